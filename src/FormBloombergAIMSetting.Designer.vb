@@ -1,0 +1,129 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class FormBloombergAIMSetting
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormBloombergAIMSetting))
+        Me.TabMain = New DevExpress.XtraTab.XtraTabControl()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.BtnOK = New DevExpress.XtraEditors.SimpleButton()
+        Me.PnHeader = New DevExpress.XtraEditors.PanelControl()
+        Me.LblTitle = New System.Windows.Forms.Label()
+        Me.PicHeader = New DevExpress.XtraEditors.PictureEdit()
+        CType(Me.TabMain, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.PnHeader, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PnHeader.SuspendLayout()
+        CType(Me.PicHeader.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TabMain
+        '
+        Me.TabMain.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabMain.Location = New System.Drawing.Point(0, 50)
+        Me.TabMain.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabMain.Name = "TabMain"
+        Me.TabMain.Size = New System.Drawing.Size(534, 361)
+        Me.TabMain.TabIndex = 62
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.BtnOK)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 411)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(534, 50)
+        Me.PanelControl1.TabIndex = 61
+        '
+        'BtnOK
+        '
+        Me.BtnOK.ImageOptions.Image = CType(resources.GetObject("BtnOK.ImageOptions.Image"), System.Drawing.Image)
+        Me.BtnOK.Location = New System.Drawing.Point(429, 5)
+        Me.BtnOK.LookAndFeel.SkinName = "Money Twins"
+        Me.BtnOK.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Office2003
+        Me.BtnOK.Name = "BtnOK"
+        Me.BtnOK.Size = New System.Drawing.Size(100, 40)
+        Me.BtnOK.TabIndex = 0
+        Me.BtnOK.Text = "BtnOK"
+        '
+        'PnHeader
+        '
+        Me.PnHeader.Controls.Add(Me.LblTitle)
+        Me.PnHeader.Controls.Add(Me.PicHeader)
+        Me.PnHeader.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PnHeader.Location = New System.Drawing.Point(0, 0)
+        Me.PnHeader.Name = "PnHeader"
+        Me.PnHeader.Size = New System.Drawing.Size(534, 50)
+        Me.PnHeader.TabIndex = 63
+        '
+        'LblTitle
+        '
+        Me.LblTitle.AutoSize = True
+        Me.LblTitle.Location = New System.Drawing.Point(75, 15)
+        Me.LblTitle.Name = "LblTitle"
+        Me.LblTitle.Size = New System.Drawing.Size(40, 13)
+        Me.LblTitle.TabIndex = 1
+        Me.LblTitle.Text = "LblTitle"
+        '
+        'PicHeader
+        '
+        Me.PicHeader.Cursor = System.Windows.Forms.Cursors.Default
+        Me.PicHeader.EditValue = CType(resources.GetObject("PicHeader.EditValue"), Object)
+        Me.PicHeader.Location = New System.Drawing.Point(25, 5)
+        Me.PicHeader.Name = "PicHeader"
+        Me.PicHeader.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.PicHeader.Properties.Appearance.Options.UseBackColor = True
+        Me.PicHeader.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.PicHeader.Properties.ShowCameraMenuItem = DevExpress.XtraEditors.Controls.CameraMenuItemVisibility.Auto
+        Me.PicHeader.Size = New System.Drawing.Size(40, 40)
+        Me.PicHeader.TabIndex = 0
+        '
+        'FormBloombergAIMSetting
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(534, 461)
+        Me.Controls.Add(Me.TabMain)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.PnHeader)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "FormBloombergAIMSetting"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "FormBloombergAIMSetting"
+        CType(Me.TabMain, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        CType(Me.PnHeader, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PnHeader.ResumeLayout(False)
+        Me.PnHeader.PerformLayout()
+        CType(Me.PicHeader.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents TabMain As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BtnOK As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PnHeader As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LblTitle As Label
+    Friend WithEvents PicHeader As DevExpress.XtraEditors.PictureEdit
+End Class

@@ -1,0 +1,4 @@
+Partial Class FormCounterParty
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,61 @@
+Partial Class FormFundPrincipal
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents TxtCompanyRegNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtCorporateName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CmbCorpStatus As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents CmbCorpIncomeSource As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents CmbEntityType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TxtJointApplicantPrincipal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblJointApplicantPrincipal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControlJointApplicantMailingAdd As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CmbJointApplicantMailCity As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbJointApplicantMailState As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbJointApplicantMailCountry As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents TxtJointApplicantMailPostcode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtJointApplicantMailAddress As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblJointApplicantMailCity As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantMailState As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantMailCountry As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantMailPostcode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantMailAddress As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControlJointApplicantAdd As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CmbJointApplicantCity As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbJointApplicantState As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbJointApplicantCountry As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents TxtJointApplicantPostcode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtJointApplicantAddress As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblJointApplicantCity As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantState As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantCountry As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantPostcode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblJointApplicantAddress As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckEditSameAddJointApplicant As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PgCorporate2 As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents PgIndividual4 As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents GridControl3 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcJACountryID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcJATIN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcJAReason As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcJAReasonDetails As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CmbTaxDeclareJointApplicant As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTaxDeclareJointApplicant As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GcprCountry As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcprTIN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcprReason As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcprReasonDetails As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CmbTaxDeclareCorporate As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTaxDeclareCorporate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCorporatePrincipal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbEmployerCity As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEmployerState As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEmployerCountry As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEmployerBusinessDetails As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TxtEmployerFax As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtEmployerContact As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtEmployerYearEmployed As DevExpress.XtraEditors.TextEdit
+
+End Class

@@ -1,0 +1,67 @@
+Partial Class FormFundPrincipal
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnExportUTFControlPerson As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnTag As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDuplicateUTFControlPerson As System.Windows.Forms.ToolStripButton
+
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCorpFaxNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCorpCountryOfRegistration As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCorpEstNetWorth As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CMBNationality As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents txtCorpMobile As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCorpMobile As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDomesticBorrow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCorpDomesticBorrow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblPaidUpCapital As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblAuthorizedCapital As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblSourceOfFund As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPaidUpCapital As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAuthorizedCapital As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSourceOfFund As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CmbCorpClientTier As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LblCorpClientTier As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbIndClientTier As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LblIndClientTier As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtEducationLevel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblEducationLevel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtNoOfDependent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtMResidenceType As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblNoOfDependent As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblMResidenceType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControlIsVulnerable As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioGroup3 As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LblCorpRisk As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbRiskCorp As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents PgRelatedParties As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents XtraScrollableControl4 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents GCSignatory As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GCShareHolders As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GCRelatedParties As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GCDirector As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ToolStripDirector As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnNewDirector As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnRefreshDirector As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnEditDirector As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDeleteDirector As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnExportDirector As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GridDirectorControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView5 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gvDirFullName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvDirIC As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvDirDesignation As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvDirEffectiveDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridSignatoryControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView7 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gvSigFullname As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,60 @@
+Partial Class FormLimitWizard
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents gvColLTLThreshold As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLTDenominator As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLTLType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PageLimitPrice As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents GridLimitPrice As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridViewLPL As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gvColLPLqStockCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLPLMaxPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLPLMinPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLPLActive As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ToolStripLimitPrice As System.Windows.Forms.ToolStrip
+    Friend WithEvents BtnLPLNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BtnLPLRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BtnLPLEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BtnLPLDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BtnLPLExcel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PageLimitTenor As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents GridLimitTenor As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridViewLTenor As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gvColLTenorProduct As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLTenor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents BtnLTenorNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BtnLTenorRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BtnLTenorEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BtnLTenorDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BtnLTenorExcel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents gvColLTenorActiveFlag As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLPLStockName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLTLCheckLevel As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColLTLAdditionalLimit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ChkDailyThresholdAlert As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblThresholdAlertLevel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridEmailAlertList As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridViewDT As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnNewDTAlert As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnRefreshDTAlert As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnEditDTAlert As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDeleteDTAlert As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnExcelDTAlert As System.Windows.Forms.ToolStripButton
+    Friend WithEvents gvColRecipient As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColDepartment As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvColEmail As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PageLimitApproval As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents GridAL As DevExpress.XtraGrid.GridControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FormOnePortFolioMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,66 @@
+Partial Class FormStockWizard
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents dvpEqtP2 As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents Wizard As DevExpress.XtraWizard.WizardControl
+    Friend WithEvents GrpSelection As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CmbStockCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents dvpMain As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents LblType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dvpSecTypeNew As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents CompletionWizardPage1 As DevExpress.XtraWizard.CompletionWizardPage
+
+    Friend WithEvents EquityMainPage As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents gcEquityMain As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CmbEqtLowerCostMV As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents dvpEqtMain As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents lblEqtLowerCostMV As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtRebatableFlag As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbEqtRebatableFlag As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblEqtRebatableRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calEqtRebatableRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents CmbEqtCountryID As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEqtCurCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEqtAssetClass As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEqtAccType As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEqtIntSector As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEqtKLSESector As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbEqtIssuerCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents txtEqtDescription As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtEqtStockName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtEqtStockCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CmbEqtIslamicFlag As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblEqtIslamic As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtListed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbEqtListedTrade As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblEqtISINCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtEqtISINCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblEqtCountryID As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtStockCycle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtAssetClass As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtCurrCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtAccType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtInternalSector As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtKLSESector As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtIssuerCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtIssuedSize As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtStockName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEqtStokCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CashMainPage As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents gcCashMain As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents calCshRebatableRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dvpCash As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents lblCashRebateRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbCshRebatableFlag As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblCashRebateFlag As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbCshCountryID As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbCshAssetClass As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbCshAccType As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbCshCP As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbCshCurCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbCshType As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents CmbCshListedTrade As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblCashListed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbCshBasis As DevExpress.XtraEditors.ComboBoxEdit
+End Class

@@ -1,0 +1,72 @@
+Partial Class FormStockWizard
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lblIRSRoundCurr As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbIRSCurrPair As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblIRSCurrPair As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIRSStockDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIRSStockName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtIRSStockDesc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtIRSStockName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbIRSIslamicFlag As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblIRSIslamicFlag As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbIRSIDSource As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblIRSIDSource As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbIRSIssuerCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblIRSIssuerCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbIRSDeclare As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblIRSDeclare As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtIRSISINCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblIRSISINCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIRSRebatableRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcIRSRebatableRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents cmbIRSRebatableFlag As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblIRSRebatableFlag As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblIRSMultiplier As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcIRSMultiplier As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dvpIRS As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents calcIRSFixTenor As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents pcTxIRSCurrAll As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pcTxtIRSCurr1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pcIRSAll As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pcIRSCurrPair As DevExpress.XtraEditors.PanelControl
+
+    'Property Page
+    Friend WithEvents PageProperty As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents dvpProperty As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents gcProMain As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TxtProStockCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblProStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblProDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtProDesc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblProPropertyName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtPropertyName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CmbProCountry As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblProCountry As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblProType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbProType As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblProCurrency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbProCurrency As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblProInActive As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbProActive As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblProLocationRating As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtProLocationRating As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblProLocationCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtProLocationCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblProAddress As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtProAddress As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents LinkedNoteMain As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents gcLNMain As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents pcTxLNCurrAll As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtLNCur2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtLNCshCP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents pcTxLNCurr1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtLNCur1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pcLNCurrAll As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblLNSettleCurr As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbLNSettleCurr As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblLNCPCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbLNIDSource As FendarenControls.FendarenLookUpEdit
+End Class

@@ -1,0 +1,55 @@
+Partial Class UCRBBondOrder
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GroupControlOrderDetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CmbBndTranMode As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTranType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picBuySell As System.Windows.Forms.PictureBox
+    Friend WithEvents cmbBndStock As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpDealDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblDealDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CalcPrice As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LblCleanPrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEditSearch As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnInstruction As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBreachLimit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBondSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmbCounterParty As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LblCounterParty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PrintingSystem1 As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents LinkPrintApproval As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents dtpValueDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblValueDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblRemarks As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CalcBuyYield As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LblFinalYield As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelDealer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBNDName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelBndName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCurrency As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblCurrency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents gcBondPurchase As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gcBondPurchaseView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCmbFundCode As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents gccAllocatedUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CalcBuyUnit As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents gccMarketValue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccWSMarketValue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccVeto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccLimit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccRepID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccLimitChk As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCalcEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents RepositoryItemCalcEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents RepositoryItemCalcEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents CalcSellUnit As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents CalcEditUnit As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents RepositoryChkEditSelect As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+End Class

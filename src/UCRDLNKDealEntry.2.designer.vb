@@ -1,0 +1,52 @@
+Partial Class UCRDLNKDealEntry
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents dvpDCI As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents grpDCIDetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents gbRateAmount As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents calcSpotPrice As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblPipSpread As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcPipSpread As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents pcExpiry As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblSpotRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPrincipalCurr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPrincipalAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblYTBank As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcYTBank As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcPrincipalAmt As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcStrikePrice As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblStrikePrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gbDateDetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblTradeDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpStartSettleDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpPlaceAccDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblExpiryDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStartSettleDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMatureAccDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTenor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dtpExpiryDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpMaturityDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblTenor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMaturityDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPlaceAccDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpMatAccDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDealID As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCP As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents txtTreasuryDealer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTreasuryDealer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDealerName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRemarks As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtStockCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnReverse As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnInstruction As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcLNKDeal As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvLNKDeal As DevExpress.XtraGrid.Views.Grid.GridView
+End Class

@@ -1,0 +1,57 @@
+Partial Class UCRPFRADealEntry
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents spcFRA As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GcFRADetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents xtcFRA As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents txtValCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblValCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mmRemarks As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents LblFixRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcFixRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LblExcelBasis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbExcelBasis As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTranType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbFixFloat As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblRemarks As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblAccountingDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblFixFloat As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcTtlFaceValue As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LblFloatRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcFloatRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dtpAccDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblTtlFaceValue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblFloatIndex As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblEndPeriod As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblStartPeriod As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCounterParty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpStartPeriod As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblSettCurrency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpEndPeriod As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents CmbTranMode As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblDealDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCounterParty As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents dtpDealDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbSettCurr As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents GcFRATransaction As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelButton As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelInfo As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LblStockApproval As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblInformation As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnReverse As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnListTrn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnListHolding As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelRemarks As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PicFRA As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents dtpPayDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblPayDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dvpFRA As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents gcFRA As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvFRA As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccFundCode As DevExpress.XtraGrid.Columns.GridColumn
+End Class

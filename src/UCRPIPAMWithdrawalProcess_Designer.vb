@@ -1,0 +1,4 @@
+Partial Class UCRPIPAMWithdrawalProcess
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class UCRPIRSDealEntry
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents gcIRS As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gcIRSOpenView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCmbFundCode As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents gccAllocatedUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CalcBuyUnit As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents gccSCProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccOtherFees As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccWSProfit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccNAV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccVeto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccLimit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccLimitChk As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccExchgRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CalcSellUnit As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents gcIRSCloseView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccCloseFund As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseAlloUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseOtherFees As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseWSProfit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseNAV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseVeto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseLimit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseLimitChk As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCloseExchgRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcIRSTransaction As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelVIRS As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnListHolding As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dtpAccDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblAccountingDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblSettCurrency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtFrequency As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblFrequency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblExcelBasis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbTranType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTranType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCounterParty As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents dtpMaturityDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblMaturityDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpNCD As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblNCD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpLCD As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblLCD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpDealDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblDealDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCounterParty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblFloatIndex As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,56 @@
+Partial Class UCRPIRSDealEntry
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents LblCFloatIndex As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCFixTenor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCSwapFloatIndex As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbCFloatIndex As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbCCurr As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents txtCValCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCStockCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCFixTenor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbCCounterParty As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents calcCRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcCSwapRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblCLCD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCMaturityDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCDealDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCAccDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpCNCD As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpCDealDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpCAccDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpCMaturityDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpCLCD As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents xtcCCIRS As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents lblCFrequency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCFrequency As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCExcelBasis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCExcelBasis As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblCRemarks As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mmCRemarks As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents dtpCValueDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblCValueDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCSwapFixFloat As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents dvpCIRS As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents cmbCSettCurr As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblCCurrencyCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCurrencyPair As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCCurrencyPair As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblPartyB As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPartyA As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCSwapCurr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents chkExchgPrincipal As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents spcIRS As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents gvCCIRS As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccCFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCUFV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCSecondPrincipal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCNetProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCSwapNetProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCFXExchgRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblCNCD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelCCIRS As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblCInformation As DevExpress.XtraEditors.LabelControl
+End Class

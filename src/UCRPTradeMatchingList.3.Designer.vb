@@ -1,0 +1,4 @@
+Partial Class UCRPTradeMatchingList
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,65 @@
+Partial Class UCRPUTFDealEntryScr
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents cmbCPCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbAgentCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents dtpTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbFundCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents dtpValueDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbStockCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblSettleMethod As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbSettleMethod As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblNetProceed As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkFullRedeem As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents calcUpfChargeAmt As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcUpfChargeRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblActualDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUpfChargeRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCommAdjustment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExpSettleDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mmRemarks As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblUpfrontRebate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbBankAccNo As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents gccTrnCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCpgCommAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccRemarks As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccReferenceNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccBankAccNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccAgentCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccUPFrCharRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccActSettleDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccValueDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTradeDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccOrderPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTrnDesc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmbCampaignCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents gccCpgUpfrontAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccAccName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccOriAccCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccAccountCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccOrderID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RPBtnDelete As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents gccSelect As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gvOrderList As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccStockCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccOrderUnits As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccGrossProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccBankCharges As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccNetProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccUPFrChargeAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccBaseCommAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccUpfrontGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccBaseCommRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCPCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTranExpenses As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcOrderList As DevExpress.XtraGrid.GridControl
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabControl2 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnExcel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnEnquiry As DevExpress.XtraEditors.SimpleButton
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class UcRUPProcUnitPricing
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class UcRPCorpEvtDeclaration
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents lblFor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtRatio As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalUnit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtOldUnit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNewBonusUnit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtOldUnit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RadioGroupRatio As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents GrpCorpEvtRounding As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents MemoEditRemarks As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents cboRoundingDecPoint As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboRoundingOpt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblRemarks As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRoundingDecPoint As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRoundingOption As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControlButton As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BtnCorpSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GrpCorpEvtDiv As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblTaxRateInPercent As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDividendRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTax As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTEDividendRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTaxExempDivCents As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblGrossDividendCents As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnCorpNew As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnAnn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GrpCorpEvtRights As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CmbEntStockCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents ChkEntCode As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtEntStockName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtExePrice As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRightEntStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtEntStockDesc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRightEntStockName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRightEntDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtMaturityDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblExeConvPrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblMaturityDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnSwitch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dtAccDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblAccountingDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gcAfCorpTranUFV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents gcAfCorpTranCostSC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents gcAfCorpPrevUFV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents gcAfCorpPRevCostFC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents gcAfCorpPrevCostSC As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents lblStatus As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCurrentEntryMode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gbCurrHolding As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents lblOthDivFeeRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOthDivFeeRate As DevExpress.XtraEditors.TextEdit
+End Class

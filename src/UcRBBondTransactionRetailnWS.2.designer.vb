@@ -1,0 +1,51 @@
+Partial Class UcRBBondTransactionRetailnWS
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents RepositoryItemCalcEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents gcBondPurchaseView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gccFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccSCProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccAllocatedUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccAdjustment As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccMarketValue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccAccInt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccNAV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcBondPurchase As DevExpress.XtraGrid.GridControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblSystemDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtSysDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCleanPrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CalcPrice As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LblFinalYield As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CalcBuyYield As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LblCoupon As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCounterParty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblValueDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpValueDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblDealDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpDealDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblLCD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpLCD As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblNCD As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpNCD As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblMaturityDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpMaturityDt As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblTranMethod As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTranMethod As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblCapitalValue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCapitalValue As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblAccrInterest As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbBndStock As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbCounterParty As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LblTranType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbBndTranMode As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTtlFaceValue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcTtlFaceValue As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents XtraScrollableControl1 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents GcBondDetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtExcelBasis As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblExcelBasis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcAccInt As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents grpCalculation As DevExpress.XtraEditors.GroupControl
+End Class

@@ -1,0 +1,55 @@
+Partial Class UcRCCashProposedDeal
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GvSelection As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvFund As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvPrinciple As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvProfit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvInjectionWithdrawal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvTotalPlacement As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvTenor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvInterestDue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvPlacementType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvFinancialInstitution As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvTradeDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvMaturityDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvFIDealer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvBankAcc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvPaymentEntity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn26 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn24 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GvAdjustment As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents MoneyMarketProposeTrn As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents btnLoadAll As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUpload As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNew As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents chkSelectAll As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents dtValueDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblValueDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GvValueDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents btnEdit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GvRemark As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnBatchUpload As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GvRolloverFlag As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvAccruedValuation As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblCurrency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCurrencyCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents GvCurrencyCode As DevExpress.XtraGrid.Columns.GridColumn
+End Class

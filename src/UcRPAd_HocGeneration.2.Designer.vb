@@ -1,0 +1,56 @@
+Partial Class UcRPAd_HocGeneration
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnGenerate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboStockCycle As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbStockCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbFundCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cboGenerateType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dvpCpnMtr As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents dtpStartdate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents dvpCshMat As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents dvpSplitFee As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents dvpCurrShadow As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents pcPaymentType As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbPaymentType As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblUTFlag As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grpSplitDetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents dtpPaymentDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents chkPayment As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblPaymentDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents rgUTFlag As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents dvpFXGain As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents dvpBndSecurity As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents dtpEnddate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbFundGrpCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents dvpDEComputation As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents txtRemarks As TextBox
+    Friend WithEvents cmbMasterId As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents FendarenLookUpEdit2 As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbInvtype As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LabelInvesttype As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelCurrentInvtype As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dvpUpdateInvestmentType As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents dvpFee As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BtnRefreshCshHolding As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutViewCard1 As DevExpress.XtraGrid.Views.Layout.LayoutViewCard
+    Friend WithEvents LayoutViewCard2 As DevExpress.XtraGrid.Views.Layout.LayoutViewCard
+    Friend WithEvents gcCshHolding As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvCshHolding As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcSelect As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcHistoryDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcMasterID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcFund As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcPurchaseDate As DevExpress.XtraGrid.Columns.GridColumn
+End Class

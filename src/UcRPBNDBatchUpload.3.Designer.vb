@@ -1,0 +1,4 @@
+Partial Class UcRPBNDBatchUpload
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class UcRPCashCapitalTrn
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

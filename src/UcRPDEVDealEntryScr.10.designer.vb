@@ -1,0 +1,4 @@
+Partial Class UcRPDEVDealEntryScr
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

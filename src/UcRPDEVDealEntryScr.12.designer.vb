@@ -1,0 +1,5 @@
+Partial Class UcRPDEVDealEntryScr
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+
+End Class

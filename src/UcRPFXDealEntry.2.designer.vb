@@ -1,0 +1,55 @@
+Partial Class UcRPFXDealEntry
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GcHeaderFX As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents XtraScrollableControl1 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents gcRelatedInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl7 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtTreasuryDealer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTreasuryDealer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtGroupID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDealNo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDealer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDealer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtCshCP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCurr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCurr1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCurr2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents gcOrderInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbCurr2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbCurr1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbFI As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblBankBuySell As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblTradeDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSettleDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpSpotDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblCounterParty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCurrPair As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbTranType2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblCurrencyPair As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbTranType1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents pcWSAmt As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmbSettCurr As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents CalcWSAmt1 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents CalcWSAmt2 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblWSAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnInstruction As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcFxTrn As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GcFund As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmbFundCode As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+End Class

@@ -1,0 +1,56 @@
+Partial Class UcRPFXDealEntryMIDENO
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GcHeaderFX As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents XtraScrollableControl1 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents gcRelatedInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtCshCP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCurr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCurr1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCurr2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents gcOrderInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbCurr2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbCurr1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbFI As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblBuySell As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblTradeDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSettleDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpSpotDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblCounterParty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCurrPair As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbTranType2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblCurrencyPair As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbTranType1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents pcAmt As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmbSettCurr As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents CalcAmt1 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents gcFxTrn As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GcFund As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmbFundCode As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents GcRetailAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCalcEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents GcRetailExRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCalcEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents GcRetailSettledAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCalcEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents GcProfit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcRemarks As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcClientRegion As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcClientType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcPCM As DevExpress.XtraGrid.Columns.GridColumn
+End Class

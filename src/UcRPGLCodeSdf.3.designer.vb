@@ -1,0 +1,59 @@
+Partial Class UcRPGLCodeSdf
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents txtCTUnGnL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCTUnGnL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCTInVal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCTInVal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCTAccre As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCTAccre As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCTAmort As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCTAmort As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPLUnFXGnL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLUnFXGnL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPLUnGnL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLUnGnL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPLInVal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLInVal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPLAccre As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLAccre As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPLAmort As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLAmort As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBSUnFXGnL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBSUnGnL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBSUnGnL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBSIncDebt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBSAccre As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBSAmort As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBSAccre As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBSAmort As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbIncDebt As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbBSUnFXGnL As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents xtpFreeForm As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gcFreeForm As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtRLoss As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtRFXLoss As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrCred As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTrDebt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRLoss As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRFXLoss As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTrCred As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTrDebt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbRFXLoss As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbRLoss As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbTrCred As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbTrDebt As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents xtpReserve As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gcReserve As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtCustCred As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCustCred As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCustDebt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCustDebt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblFXControl As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtFXControl As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPLUnGnLAFS As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPLUnGnLAFS As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblBSUnGnLAFS As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtBSUnGnLAFS As DevExpress.XtraEditors.TextEdit
+
+End Class

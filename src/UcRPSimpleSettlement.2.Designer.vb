@@ -1,0 +1,52 @@
+Partial Class UcRPSimpleSettlement
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GcSettleInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents dtpSettleDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblSettlementDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblProductType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnListTran As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkSelectAll As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents gcUnsettleTran As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents chkSelect As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents gccSCProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccSettlement As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccAdjustment As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTrnCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCalcEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents gccBankAcc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccFundName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccStockCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccStockName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTradeDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccPayDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents gccFCProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccCounterParty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTrnID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccPaymentEntity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccStockCurrency As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccSettCurr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccUnit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gccTax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GcFilterInformation As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LblBrokerCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblOmnibusAcc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblUnitTrust As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblFundCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboUnitTrust As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboTran As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTransaction As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gccUT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents CmbProductType As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbFundGrp As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbBroker As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbFundCode As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents cmbStockCode As FendarenControls.FendarenLookUpEdit
+End Class

@@ -1,0 +1,4 @@
+Partial Class UcRPTransferInOut
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

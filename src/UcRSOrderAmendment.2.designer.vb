@@ -1,0 +1,53 @@
+Partial Class UcRSOrderAmendment
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents PnHeader As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LblPrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GrpOrderPanel As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents BtnListOrder As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CmbStock As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblSecCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PnFooter As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BtnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridOrderAmend As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BtnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GvColManager As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColFundName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColFundValue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColCurrentPerc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColQuantity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColRulesMax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColCurrentHolding As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColTargetPerc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DtTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblTradeDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DtSettleDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblSettleDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GrpOrderRelatedInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LblCurrency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtCPName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtCurrency As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtLastPrice As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblLastPrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GvColPCM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColqFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColRemark As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TxtPrice As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GvColERate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColFundCurrency As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TxtQuantity As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents BtnIncreaseLimit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PnNetPurchaseThreshold As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LblNPTAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCPLAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblNPT As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCPL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnMoreDetails As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CmbTranType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTransactionType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbBroker As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LblSecurityName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ChartPrice As DevExpress.XtraCharts.ChartControl
+End Class

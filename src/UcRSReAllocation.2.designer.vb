@@ -1,0 +1,61 @@
+Partial Class UcRSReAllocation
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents PnHeader As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GrpReallocationPanel As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PnFooter As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BtnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridOrderAllocation As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BtnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GvColManager As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColFundName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColFundValue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColAllQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColRuleMax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColOriOrder As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColBrokerage As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColClearingFee As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColStampDuty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColOtherFee As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColCHolding As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColGrossProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColNetProceed As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GrpAllocationRelatedInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LblCurrency As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtCPName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtCurrency As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblTotalOrder As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtTotalOrder As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblCP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtSpecRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtFinalPrice As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtTotalUnitDone As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DtTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblTradeDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DtSettleDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LblSettlementDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblSpecialRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ChkMarriedDeal As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LblPrice As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblTotalUnitDone As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnListOrder As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CmbStock As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblSecCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GvColqFundCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColRemark As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColFundCurrency As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColERate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvColAlloPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TxtVWAP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PnDailyPurchaseThreshold As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LblNPTAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCPLAmt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblNPT As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblCPL As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbTranType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LblTransactionType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnMoreDetails As DevExpress.XtraEditors.SimpleButton
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class UcUTFCorporateEvt
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

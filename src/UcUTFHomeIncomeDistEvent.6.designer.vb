@@ -1,0 +1,55 @@
+Partial Class UcUTFHomeIncomeDistEvent
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents pHeader As Panel
+    Friend WithEvents LblHeaderDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents xtcEvent As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xtpDeclareEvent As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcWTHTaxUnit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcReinvestUnit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CalcWTHTaxAmt As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CalcWTHTax As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcGDistPerUnit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRemarks As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpEntitlementDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbDistType As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents calcTotUnits As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcReInvestAmt As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcForTaxation As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblForTaxation As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcLocTaxation As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblLocTaxation As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcNetDist As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblNetDist As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents btnHolDetails As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkReinvest As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblReinvestDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpReInvestDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents calcNonTaxInc As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcNonAllowExp As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents calcTaxIncome As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblPayDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpPayDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtDistNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDistNo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDistType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkNewEvent As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents calcTaxRate As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calcDistPerUnit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents txtStatus As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,4 @@
+Partial Class UcRPEnquiry
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class
