@@ -1,17 +1,17 @@
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Grid
-Imports RiskkCommonLib
+Imports FendarenCommonLib
 Imports DevExpress.Utils.DragDrop
 Imports DevExpress.XtraDataLayout.Helpers
 Imports DevExpress.XtraEditors.DXErrorProvider
 Imports DevExpress.Utils.MVVM
 Imports DevExpress.XtraGrid.Localization
-Imports RiskkMultilingual
-Imports RiskkServiceRef
-Imports RiskkServiceRef.SharedDataSet
-Imports RiskkServiceRef.RiskkServices
-Imports RiskkServiceRef.RS_Cashnet
-Imports RiskkServiceRef.RS_SDFCP
+Imports FendarenMultilingual
+Imports FendarenServiceRef
+Imports FendarenServiceRef.SharedDataSet
+Imports FendarenServiceRef.FendarenServices
+Imports FendarenServiceRef.RS_Cashnet
+Imports FendarenServiceRef.RS_SDFCP
 
 
 Partial Public Class FormAgent
@@ -157,7 +157,7 @@ Partial Public Class FormAgent
                         ' Set on every save, so it records the user and time of the last change,
                         ' not the creator.
                         .KeyInBy = SecurityManager.CurrentUser.U_ID
-                        .KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                        .KeyInDate = FendarenServices.UtilityService.g_dtSysNow
 
                     End With
                     DTDataAgent.Rows.Add(DRDataAgent)
@@ -168,14 +168,14 @@ Partial Public Class FormAgent
                     ' Starting from the stored product rows lets the Find calls tell a new asset
                     ' class from an existing one. Rows added or deleted here are applied together
                     ' by UpdateAgentProduct.
-                    DTDataAgentProduct = RiskkServices.SDFCPService.GetAgentProductByAgent(TxtCode.Text)
+                    DTDataAgentProduct = FendarenServices.SDFCPService.GetAgentProductByAgent(TxtCode.Text)
 
                     ''ADD NEW BASE RATE
                     Dim DTBaseRate As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
                     ' Holds every stored "ALL" base-rate row for the agent. New rates are added
                     ' here and superseded ones are marked deleted, then everything is sent in one
                     ' call near the end.
-                    DTBaseRate = RiskkServices.SDFCPService.GetAgentAccountCAT(TxtCode.Text, "ALL")
+                    DTBaseRate = FendarenServices.SDFCPService.GetAgentAccountCAT(TxtCode.Text, "ALL")
 
                     Dim DTBaseRateCheck As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
 
@@ -197,13 +197,13 @@ Partial Public Class FormAgent
                         ' One lookup per grid row finds a stored rate for this agent, asset class,
                         ' effective date and category "ALL". When it finds one, that rate is
                         ' overwritten. When it finds none, a new dated row is inserted.
-                        DTBaseRateCheck = RiskkServices.SDFCPService.GetAgentAssetClassDate(TxtCode.Text, StartDate, strCommAsset, "ALL")
+                        DTBaseRateCheck = FendarenServices.SDFCPService.GetAgentAssetClassDate(TxtCode.Text, StartDate, strCommAsset, "ALL")
 
                         'add 20082025
                         Dim DTBaseRateSmall As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
-                        DTBaseRateSmall = RiskkServices.SDFCPService.GetAgentAssetClassDateSmall(TxtCode.Text, StartDate, strCommAsset, "ALL")
+                        DTBaseRateSmall = FendarenServices.SDFCPService.GetAgentAssetClassDateSmall(TxtCode.Text, StartDate, strCommAsset, "ALL")
                         Dim DTBaseRateBig As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
-                        DTBaseRateBig = RiskkServices.SDFCPService.GetAgentAssetClassDateBig(TxtCode.Text, StartDate, strCommAsset, "ALL")
+                        DTBaseRateBig = FendarenServices.SDFCPService.GetAgentAssetClassDateBig(TxtCode.Text, StartDate, strCommAsset, "ALL")
 
                         If DTAgentAssetClass(i).Item("Eligible") = True Then
 
@@ -214,7 +214,7 @@ Partial Public Class FormAgent
                                 DRDataAgentProduct.qAgentCode = TxtCode.Text
                                 DRDataAgentProduct.qComAssetClass = strCommAsset
                                 DRDataAgentProduct.KeyInBy = SecurityManager.CurrentUser.U_ID
-                                DRDataAgentProduct.KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                                DRDataAgentProduct.KeyInDate = FendarenServices.UtilityService.g_dtSysNow
 
                                 DTDataAgentProduct.Rows.Add(DRDataAgentProduct)
                             End If
@@ -226,13 +226,13 @@ Partial Public Class FormAgent
                                 With DTBaseRateCheck(0)
                                     .BaseRate = BaseRate
                                     .KeyInBy = SecurityManager.CurrentUser.U_ID
-                                    .KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                                    .KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                                 End With
                                 ' An existing rate at this exact effective date is sent to the
                                 ' service immediately, inside the loop. It is therefore written
                                 ' before the agent, product and other tables at the end. If a
                                 ' later call throws, this change stays saved.
-                                RiskkServices.SDFCPService.UpdateAgentBaseRate(DTBaseRateCheck)
+                                FendarenServices.SDFCPService.UpdateAgentBaseRate(DTBaseRateCheck)
 
                             Else
                                 '// Delete BR yang sama tahun
@@ -263,7 +263,7 @@ Partial Public Class FormAgent
                                 addBaseRate.qCommAssetClass = strCommAsset
                                 addBaseRate.AccountCAT = "ALL"
                                 addBaseRate.BaseRate = BaseRate
-                                addBaseRate.KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                                addBaseRate.KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                                 addBaseRate.KeyInBy = SecurityManager.CurrentUser.U_ID
                                 DTBaseRate.Rows.Add(addBaseRate)
                             End If
@@ -289,34 +289,34 @@ Partial Public Class FormAgent
                     ' They are deleted one key at a time, straight away, before the upserts below,
                     ' and are not restored if a later call fails.
                     For i = 0 To DTRemoveLicense.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteLicenseInfo(TxtCode.Text, DTRemoveLicense(i).LicenseType)
+                        FendarenServices.SDFCPService.DeleteLicenseInfo(TxtCode.Text, DTRemoveLicense(i).LicenseType)
                     Next
 
                     For i = 0 To DTRemoveLending.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteLendingInfo(TxtCode.Text, DTRemoveLending(i).qLicenseAgent, DTRemoveLending(i).LicenseType)
+                        FendarenServices.SDFCPService.DeleteLendingInfo(TxtCode.Text, DTRemoveLending(i).qLicenseAgent, DTRemoveLending(i).LicenseType)
                     Next
 
 
                     For i = 0 To DTRemoveOthCode.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteOthCodeMapinfo(TxtCode.Text, DTRemoveOthCode(i).SourceType)
+                        FendarenServices.SDFCPService.DeleteOthCodeMapinfo(TxtCode.Text, DTRemoveOthCode(i).SourceType)
                     Next
 
                     ' Special rates are deleted by their own AccountCAT, not by the fixed "ALL"
                     ' used for the asset-class base rates.
                     For i = 0 To DTRemoveSpecialRate.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteAgentBaseRate(TxtCode.Text, DTRemoveSpecialRate(i).EffectiveDate, DTRemoveSpecialRate(i).qCommAssetClass, DTRemoveSpecialRate(i).AccountCAT)
+                        FendarenServices.SDFCPService.DeleteAgentBaseRate(TxtCode.Text, DTRemoveSpecialRate(i).EffectiveDate, DTRemoveSpecialRate(i).qCommAssetClass, DTRemoveSpecialRate(i).AccountCAT)
                     Next
 
                     ' The agent row is written before the tables that carry its code.
-                    RiskkServices.SDFCPService.UpdateAgent(DTDataAgent)
-                    RiskkServices.SDFCPService.UpdateAgentLicenseInfo(DTLicense)
-                    RiskkServices.SDFCPService.UpdateAgentProduct(DTDataAgentProduct)
-                    RiskkServices.SDFCPService.UpdateAgentLendingTagging(DTLending)
-                    RiskkServices.SDFCPService.UpdateAgentOtherCode(DTOtherCode)
-                    RiskkServices.SDFCPService.UpdateAgentBaseRate(DTBaseRate)
+                    FendarenServices.SDFCPService.UpdateAgent(DTDataAgent)
+                    FendarenServices.SDFCPService.UpdateAgentLicenseInfo(DTLicense)
+                    FendarenServices.SDFCPService.UpdateAgentProduct(DTDataAgentProduct)
+                    FendarenServices.SDFCPService.UpdateAgentLendingTagging(DTLending)
+                    FendarenServices.SDFCPService.UpdateAgentOtherCode(DTOtherCode)
+                    FendarenServices.SDFCPService.UpdateAgentBaseRate(DTBaseRate)
                     ' Both the base-rate chart and the special-rate grid are stored through the
                     ' same base-rate service call.
-                    RiskkServices.SDFCPService.UpdateAgentBaseRate(DTSpecialRate)
+                    FendarenServices.SDFCPService.UpdateAgentBaseRate(DTSpecialRate)
 
 
                 Else ''UPDATE EXISTING AGENT
@@ -324,7 +324,7 @@ Partial Public Class FormAgent
                     ' The existing agent is looked up by m_Code, while every child table below is
                     ' keyed by TxtCode.Text. If the lookup returns no row, the agent fields are
                     ' not updated, but the child tables are still saved.
-                    DTDataAgentDup = RiskkServices.SDFCPService.GetAgentData(m_Code)
+                    DTDataAgentDup = FendarenServices.SDFCPService.GetAgentData(m_Code)
 
                     If DTDataAgentDup.Rows.Count > 0 Then
                         Dim DRCurRowDup = DTDataAgentDup(0)
@@ -427,19 +427,19 @@ Partial Public Class FormAgent
                             ' Set on every save, so it records the user and time of the last
                             ' change, not the creator.
                             .KeyInBy = SecurityManager.CurrentUser.U_ID
-                            .KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                            .KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                         End With
 
                     End If
 
                     Dim DTDataAgentProduct As New RS_SDFCP.DsProAgyBo._AgentAssetClassSdfDataTable
 
-                    DTDataAgentProduct = RiskkServices.SDFCPService.GetAgentProductByAgent(TxtCode.Text)
+                    DTDataAgentProduct = FendarenServices.SDFCPService.GetAgentProductByAgent(TxtCode.Text)
 
                     ''ADD NEW BASE RATE   
                     'BR Agent APC Based
                     Dim DTBaseRate As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
-                    DTBaseRate = RiskkServices.SDFCPService.GetAgentAccountCAT(TxtCode.Text, "ALL")
+                    DTBaseRate = FendarenServices.SDFCPService.GetAgentAccountCAT(TxtCode.Text, "ALL")
 
                     Dim DTBaseRateCheck As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
 
@@ -456,13 +456,13 @@ Partial Public Class FormAgent
                         StartDate = DTAgentAssetClass(i).Item("EffectiveDate")
                         BaseRate = DTAgentAssetClass(i).Item("BaseRate")
 
-                        DTBaseRateCheck = RiskkServices.SDFCPService.GetAgentAssetClassDate(TxtCode.Text, StartDate, strCommAsset, "ALL")
+                        DTBaseRateCheck = FendarenServices.SDFCPService.GetAgentAssetClassDate(TxtCode.Text, StartDate, strCommAsset, "ALL")
 
                         'add 20082025
                         Dim DTBaseRateSmall As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
-                        DTBaseRateSmall = RiskkServices.SDFCPService.GetAgentAssetClassDateSmall(TxtCode.Text, StartDate, strCommAsset, "ALL")
+                        DTBaseRateSmall = FendarenServices.SDFCPService.GetAgentAssetClassDateSmall(TxtCode.Text, StartDate, strCommAsset, "ALL")
                         Dim DTBaseRateBig As New RS_SDFCP.DsProAgyBo._AgentBaseRateChartSdfDataTable
-                        DTBaseRateBig = RiskkServices.SDFCPService.GetAgentAssetClassDateBig(TxtCode.Text, StartDate, strCommAsset, "ALL")
+                        DTBaseRateBig = FendarenServices.SDFCPService.GetAgentAssetClassDateBig(TxtCode.Text, StartDate, strCommAsset, "ALL")
                         If DTAgentAssetClass(i).Item("Eligible") = True Then
 
                             If DTDataAgentProduct.FindByqAgentCodeqComAssetClass(TxtCode.Text, strCommAsset) Is Nothing Then
@@ -470,7 +470,7 @@ Partial Public Class FormAgent
                                 DRDataAgentProduct.qAgentCode = TxtCode.Text
                                 DRDataAgentProduct.qComAssetClass = strCommAsset
                                 DRDataAgentProduct.KeyInBy = SecurityManager.CurrentUser.U_ID
-                                DRDataAgentProduct.KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                                DRDataAgentProduct.KeyInDate = FendarenServices.UtilityService.g_dtSysNow
 
                                 DTDataAgentProduct.Rows.Add(DRDataAgentProduct)
 
@@ -482,9 +482,9 @@ Partial Public Class FormAgent
                                 With DTBaseRateCheck(0)
                                     .BaseRate = BaseRate
                                     .KeyInBy = SecurityManager.CurrentUser.U_ID
-                                    .KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                                    .KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                                 End With
-                                RiskkServices.SDFCPService.UpdateAgentBaseRate(DTBaseRateCheck)
+                                FendarenServices.SDFCPService.UpdateAgentBaseRate(DTBaseRateCheck)
 
                             Else
                                 '// Delete BR yang sama tahun
@@ -506,7 +506,7 @@ Partial Public Class FormAgent
                                 addBaseRate.qCommAssetClass = strCommAsset
                                 addBaseRate.AccountCAT = "ALL"
                                 addBaseRate.BaseRate = BaseRate
-                                addBaseRate.KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                                addBaseRate.KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                                 addBaseRate.KeyInBy = SecurityManager.CurrentUser.U_ID
                                 DTBaseRate.Rows.Add(addBaseRate)
                             End If
@@ -524,35 +524,35 @@ Partial Public Class FormAgent
                     DTSpecialRate = gcSpecialRate.DataSource
 
                     For i = 0 To DTRemoveLicense.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteLicenseInfo(TxtCode.Text, DTRemoveLicense(i).LicenseType)
+                        FendarenServices.SDFCPService.DeleteLicenseInfo(TxtCode.Text, DTRemoveLicense(i).LicenseType)
                     Next
 
                     For i = 0 To DTRemoveLending.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteLendingInfo(TxtCode.Text, DTRemoveLending(i).qLicenseAgent, DTRemoveLending(i).LicenseType)
+                        FendarenServices.SDFCPService.DeleteLendingInfo(TxtCode.Text, DTRemoveLending(i).qLicenseAgent, DTRemoveLending(i).LicenseType)
                     Next
 
                     For i = 0 To DTRemoveOthCode.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteOthCodeMapinfo(TxtCode.Text, DTRemoveOthCode(i).SourceType)
+                        FendarenServices.SDFCPService.DeleteOthCodeMapinfo(TxtCode.Text, DTRemoveOthCode(i).SourceType)
                     Next
 
 
                     For i = 0 To DTRemoveOthCode.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteOthCodeMapinfo(TxtCode.Text, DTRemoveOthCode(i).SourceType)
+                        FendarenServices.SDFCPService.DeleteOthCodeMapinfo(TxtCode.Text, DTRemoveOthCode(i).SourceType)
                     Next
 
                     For i = 0 To DTRemoveSpecialRate.Rows.Count - 1
-                        RiskkServices.SDFCPService.DeleteAgentBaseRate(TxtCode.Text, DTRemoveSpecialRate(i).EffectiveDate, DTRemoveSpecialRate(i).qCommAssetClass, DTRemoveSpecialRate(i).AccountCAT)
+                        FendarenServices.SDFCPService.DeleteAgentBaseRate(TxtCode.Text, DTRemoveSpecialRate(i).EffectiveDate, DTRemoveSpecialRate(i).qCommAssetClass, DTRemoveSpecialRate(i).AccountCAT)
                     Next
 
-                    RiskkServices.SDFCPService.UpdateAgent(DTDataAgentDup)
-                    RiskkServices.SDFCPService.UpdateAgentLicenseInfo(DTLicense)
+                    FendarenServices.SDFCPService.UpdateAgent(DTDataAgentDup)
+                    FendarenServices.SDFCPService.UpdateAgentLicenseInfo(DTLicense)
                     ' Applies the product rows added for newly eligible classes and the deletions
                     ' for unticked ones in a single call.
-                    RiskkServices.SDFCPService.UpdateAgentProduct(DTDataAgentProduct)
-                    RiskkServices.SDFCPService.UpdateAgentLendingTagging(DTLending)
-                    RiskkServices.SDFCPService.UpdateAgentOtherCode(DTOtherCode)
-                    RiskkServices.SDFCPService.UpdateAgentBaseRate(DTBaseRate)
-                    RiskkServices.SDFCPService.UpdateAgentBaseRate(DTSpecialRate)
+                    FendarenServices.SDFCPService.UpdateAgentProduct(DTDataAgentProduct)
+                    FendarenServices.SDFCPService.UpdateAgentLendingTagging(DTLending)
+                    FendarenServices.SDFCPService.UpdateAgentOtherCode(DTOtherCode)
+                    FendarenServices.SDFCPService.UpdateAgentBaseRate(DTBaseRate)
+                    FendarenServices.SDFCPService.UpdateAgentBaseRate(DTSpecialRate)
 
                 End If
 

@@ -8,7 +8,7 @@ Imports System.Drawing.Drawing2D
 Imports System.Windows.Forms
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraLayout
-Imports FendarenCommonLib.ExceptionPolicy
+Imports ObreRo.ExceptionPolicy
 Imports System.Transactions
 Imports System.Globalization
 Imports FendarenServiceRef.RS_Setting

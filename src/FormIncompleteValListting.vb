@@ -1,5 +1,5 @@
 Imports DevExpress.Utils
-Imports RiskkCommonLib.ClassCommonLib
+Imports FendarenCommonLib.ClassCommonLib
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Public Class FormIncompleteValListting
     Dim sFundCode As String
@@ -18,7 +18,7 @@ Public Class FormIncompleteValListting
     End Sub
 
     Private Sub ApplyUIText()
-        Dim m_oLanguage As RiskkMultilingual.Class_EN_US = MYLanguage
+        Dim m_oLanguage As FendarenMultilingual.Class_EN_US = MYLanguage
 
         Me.Text = m_oLanguage.Hdr_IncompleteValList
         gccHistoryDate.Caption = m_oLanguage.Col_HistoryDate
@@ -56,9 +56,9 @@ Public Class FormIncompleteValListting
     Private Sub LoadIncompleteValList()
 
         gcValChk.DataSource = Nothing
-        Dim m_dtValChk As New RiskkServiceRef.RS_SDFSODEOD.DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable
+        Dim m_dtValChk As New FendarenServiceRef.RS_SDFSODEOD.DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable
 
-        m_dtValChk = RiskkServiceRef.RiskkServices.SDFSODEODService.GetIncompleteValList(sFundCode, dtValDate, iCycle)
+        m_dtValChk = FendarenServiceRef.FendarenServices.SDFSODEODService.GetIncompleteValList(sFundCode, dtValDate, iCycle)
         ' The grid sorts and groups by CheckType, so the column must exist before binding.
         If m_dtValChk.Columns.Contains("CheckType") = False Then
             m_dtValChk.Columns.Add("CheckType", GetType(System.String))

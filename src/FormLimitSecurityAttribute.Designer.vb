@@ -23,7 +23,7 @@ Partial Class FormLimitSecurityAttribute
         Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormLimitSecurityAttribute))
         Me.GrpLimitSecurityAttribute = New DevExpress.XtraEditors.GroupControl()
-        Me.CmbSecurity = New RiskkControls.RiskkLookUpEdit()
+        Me.CmbSecurity = New FendarenControls.FendarenLookUpEdit()
         Me.LblSecurity = New DevExpress.XtraEditors.LabelControl()
         Me.PnFooter = New DevExpress.XtraEditors.PanelControl()
         Me.BtnSave = New DevExpress.XtraEditors.SimpleButton()
@@ -164,7 +164,7 @@ Partial Class FormLimitSecurityAttribute
 
     End Sub
     Friend WithEvents GrpLimitSecurityAttribute As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents CmbSecurity As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents CmbSecurity As FendarenControls.FendarenLookUpEdit
     Friend WithEvents LblSecurity As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PnFooter As DevExpress.XtraEditors.PanelControl
     Friend WithEvents BtnSave As DevExpress.XtraEditors.SimpleButton

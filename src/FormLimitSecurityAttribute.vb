@@ -1,6 +1,6 @@
 Imports DevExpress.XtraEditors.Controls
-Imports RiskkServiceRef.RiskkServices
-Imports RiskkServiceRef
+Imports FendarenServiceRef.FendarenServices
+Imports FendarenServiceRef
 Public Class FormLimitSecurityAttribute
     Dim m_LimitType As String = ""
     Dim m_Attribute As String = ""
@@ -104,7 +104,7 @@ Public Class FormLimitSecurityAttribute
             ' only here.
             If dvpSave.Validate() Then
                 Dim dtStockAttributeDataTable As New RS_SDFCompliance.dsSDFCompliance._Limit_StockAttributeDataTable
-                dtStockAttributeDataTable = RiskkServices.SDFComplianceService.GetStockAttributeByStockCode_LimitType_Attribute(CmbSecurity.Text, m_LimitType, m_Attribute)
+                dtStockAttributeDataTable = FendarenServices.SDFComplianceService.GetStockAttributeByStockCode_LimitType_Attribute(CmbSecurity.Text, m_LimitType, m_Attribute)
 
                 ' Any returned row means this security, limit type and attribute are already
                 ' linked.
@@ -120,12 +120,12 @@ Public Class FormLimitSecurityAttribute
                         .qStockCode = CmbSecurity.Text
                         .LimitType = m_LimitType
                         .Attribute = m_Attribute
-                        .KeyInDate = RiskkServices.UtilityService.g_dtSysNow
+                        .KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                         .KeyInBy = SecurityManager.CurrentUser.U_ID
                     End With
                     dtStockAttributeDataTable.Rows.Add(drStockAttribute)
 
-                    RiskkServices.SDFComplianceService.Update_Limit_StockAttribute(dtStockAttributeDataTable)
+                    FendarenServices.SDFComplianceService.Update_Limit_StockAttribute(dtStockAttributeDataTable)
                     MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.Close()
 

@@ -45,7 +45,7 @@ Partial Public Class FormOnePortFolioMain
             ' The policy decides what happens to the error. When it returns True, the bare Throw
             ' rethrows the same exception with its original stack trace. When it returns False,
             ' the error is absorbed and the click simply ends.
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -60,7 +60,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPIssuer As UCIssuerList = New UCIssuerList
             FormRadarPortFolioMain.AddUC(UCRPIssuer, "Issuer List")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -75,7 +75,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPMultiPurposeCorpExe As UCRPMultiPurposeCorpExe = New UCRPMultiPurposeCorpExe
             FormRadarPortFolioMain.AddUC(UCRPMultiPurposeCorpExe, "Multi Purpose Corporate Exercise")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -94,7 +94,7 @@ Partial Public Class FormOnePortFolioMain
             ' closed.
             FormCurrencyRate.ShowDialog()
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -109,7 +109,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCEQTBroker As UCEQTBrokerList = New UCEQTBrokerList
             FormRadarPortFolioMain.AddUC(UCEQTBroker, "EQT Broker List")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -124,7 +124,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCPriceUploadSource As UCPriceUploadList = New UCPriceUploadList
             FormRadarPortFolioMain.AddUC(UCPriceUploadSource, "Price Upload Source")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -139,7 +139,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPGLChart As New UcRPGLChartSdf
             FormRadarPortFolioMain.AddUC(UCRPGLChart, "General GL Chart")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -156,7 +156,7 @@ Partial Public Class FormOnePortFolioMain
             FormPrice.ShowDialog()
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -172,7 +172,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRPBenchMarkRateEntry, "Bench Mark Rate Processing")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -188,7 +188,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRPSpIndexGen, "Special Index Generation")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -203,7 +203,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRPTransferInOut, "Bond Transfer In and Out")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -219,7 +219,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRPTransferInOut, "Equity Transfer In and Out")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -234,7 +234,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPEditStockCode As UCRPEditStockCode = New UCRPEditStockCode
             FormRadarPortFolioMain.AddUC(UCRPEditStockCode, "Edit Stock Code")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -249,7 +249,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPBankAcc As UcRPModifyBankAccNo = New UcRPModifyBankAccNo
             FormRadarPortFolioMain.AddUC(UCRPBankAcc, "Modify Bank Account No.")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -265,7 +265,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(SdfRPTransaction, "Front Office Fee Adjustment")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -281,7 +281,7 @@ Partial Public Class FormOnePortFolioMain
             Dim frmStrategyList As FormStrategyList = New FormStrategyList
             My.Forms.FormStrategyList.ShowDialog()
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -301,7 +301,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRPLNKDeal, "Linked Note Deal Entry")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -316,7 +316,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPIRSDealEntry As UCRPIRSDealEntry = New UCRPIRSDealEntry
             FormRadarPortFolioMain.AddUC(UCRPIRSDealEntry, "IRS Deal Entry")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -330,7 +330,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCCurrencyPairList As New UCCurrencyPairList
             FormRadarPortFolioMain.AddUC(UCCurrencyPairList, "Currency Pair")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -344,7 +344,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPFRADealEntry As UCRPFRADealEntry = New UCRPFRADealEntry
             FormRadarPortFolioMain.AddUC(UCRPFRADealEntry, "FRA Deal Entry")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -359,7 +359,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPBNDRatingAgency As UCBNDRatingAgencyList = New UCBNDRatingAgencyList
             FormRadarPortFolioMain.AddUC(UCRPBNDRatingAgency, "BND Rating Agency")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -375,7 +375,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRPGSTServPmt, "GST Service Payment")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -390,7 +390,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPAutoTradeMatching As New UCRPTradeMatchingList
             FormRadarPortFolioMain.AddUC(UCRPAutoTradeMatching, "Trade Matching")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -404,7 +404,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPFwdCurveHst = New UcRDFwdCurveHst
             FormRadarPortFolioMain.AddUC(UCRPFwdCurveHst, "Forward Curve History")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -421,7 +421,7 @@ Partial Public Class FormOnePortFolioMain
             Dim frmDiminution As FormDiminutionPct = New FormDiminutionPct()
             frmDiminution.ShowDialog()
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -435,7 +435,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRPShariahReclass As UcRPShariahReclassUpload = New UcRPShariahReclassUpload
             FormRadarPortFolioMain.AddUC(UCRPShariahReclass, "Shariah Reclassification Upload")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -450,7 +450,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRSOrder As UcRSOrderMultiFund = New UcRSOrderMultiFund
             FormRadarPortFolioMain.AddUC(UCRSOrder, "Order")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -462,7 +462,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRSAllocation, "Allocation")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -475,7 +475,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRSCombineOrder, "Combine Order")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -488,7 +488,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRSCancelOrder, "Cancel Order")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -501,7 +501,7 @@ Partial Public Class FormOnePortFolioMain
             FormRadarPortFolioMain.AddUC(UCRSOrderAmendment, "Order Amendment")
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -513,7 +513,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UCRsReAllocation As UcRSReAllocation = New UcRSReAllocation
             FormRadarPortFolioMain.AddUC(UCRsReAllocation, "Re-Allocation")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -593,7 +593,7 @@ Partial Public Class FormOnePortFolioMain
                 frmRSPrintConfirmation.Dispose()
             End If
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -607,7 +607,7 @@ Partial Public Class FormOnePortFolioMain
             UcRPFundView.Set_ProductType("EQT")
             FormRadarPortFolioMain.AddUC(UcRPFundView, "Equity-Fund View")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -620,7 +620,7 @@ Partial Public Class FormOnePortFolioMain
             UcRPStockView.Set_ProductType("EQT")
             FormRadarPortFolioMain.AddUC(UcRPStockView, "Equity-Stock View")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -631,7 +631,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UcRSOrderData As New UcRSOrderData
             FormRadarPortFolioMain.AddUC(UcRSOrderData, "Order Data")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -642,7 +642,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UcRSBrokerView As New UcRSBrokerView
             FormRadarPortFolioMain.AddUC(UcRSBrokerView, "Broker View")
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -659,7 +659,7 @@ Partial Public Class FormOnePortFolioMain
             frmRadarStockDealingInstruction.ShowDialog()
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -724,7 +724,7 @@ Partial Public Class FormOnePortFolioMain
             NewForm.Show()
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -739,7 +739,7 @@ Partial Public Class FormOnePortFolioMain
             frmRadarStockGenerateBrokerConfirmationEmail.ShowDialog()
 
         Catch ex As Exception
-            If Security.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try

@@ -51,7 +51,7 @@ Public Class FormRAGCampaignSDF
                     SetCMB(v_ObjCmb, ds_GeneralCMB, sGridCol, sGridHdr, sGridWidth, 0, 0)
             End Select
         Catch ex As Exception
-            If FendarenServiceRef.ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
         End Try
     End Sub
 
@@ -77,7 +77,7 @@ Public Class FormRAGCampaignSDF
                 End Select
             End If
         Catch ex As Exception
-            If FendarenServiceRef.ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
         End Try
     End Sub
 
@@ -244,7 +244,7 @@ Public Class FormRAGCampaignSDF
                 Me.Close()
             End If
         Catch ex As Exception
-            If FendarenServiceRef.ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
         End Try
 
     End Sub
@@ -280,7 +280,7 @@ Public Class FormRAGCampaignSDF
                 Next
             End If
         Catch ex As Exception
-            If FendarenServiceRef.ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
         End Try
     End Sub
 

@@ -1,6 +1,6 @@
 #Region "Imports"
 Imports System
-Imports RiskkServiceRef
+Imports FendarenServiceRef
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views
 #End Region
@@ -14,7 +14,7 @@ Partial Public Class FormRLApplicationSdf
     ''' The business date is fetched once, when the form is created, and every date default in
     ''' Initialise uses that value.
     ''' </summary>
-    Dim dtBizDate As DateTime = RiskkServices.UtilityService.GetBoBizDate(0, 0)
+    Dim dtBizDate As DateTime = FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Dim sBorrowerCode As String = ""
     Dim sSecAgentCode As String = ""
     Dim m_sLoanAccCode As String = ""
@@ -156,11 +156,11 @@ Partial Public Class FormRLApplicationSdf
                 ModClientUtility.QuickCMBLoad("COUNTRYSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
 
             Case "CMBBORROWER"
-                Dim dsBorrower = RiskkServices.UtilityService.GetLookUpData("qBorrowerCode|BorrowerName", "BoLonBorrowerSdf", v_sKey, Nothing, Nothing, Nothing)
+                Dim dsBorrower = FendarenServices.UtilityService.GetLookUpData("qBorrowerCode|BorrowerName", "BoLonBorrowerSdf", v_sKey, Nothing, Nothing, Nothing)
                 SetCMB(v_ObjCmb, dsBorrower, "qBorrowerCode|BorrowerName", MYLanguage.Stt_BorrowerCode + "|" + MYLanguage.Stt_BorrowerName, "100|250", 0, 0)
 
             Case "CMBSECAGENTCODE"
-                Dim dsSecAgent = RiskkServices.UtilityService.GetLookUpData("qSecAgentCode|SecAgentName", "BoLonSecAgentSdf", v_sKey, Nothing, Nothing, Nothing)
+                Dim dsSecAgent = FendarenServices.UtilityService.GetLookUpData("qSecAgentCode|SecAgentName", "BoLonSecAgentSdf", v_sKey, Nothing, Nothing, Nothing)
                 SetCMB(v_ObjCmb, dsSecAgent, "qSecAgentCode|SecAgentName", MYLanguage.Stt_SecAgentCode + "|" + MYLanguage.Stt_SecAgentName, "100|250", 0, 0)
 
             Case "CMBASSETCLASS"
@@ -171,7 +171,7 @@ Partial Public Class FormRLApplicationSdf
 
     Private Sub LoadBorrower(ByVal v_sBorrowerCode As String)
         Dim dtBorrower As New RS_RadarLoan.DSProLonBo.BoLonBorrowerSdfDataTable
-        dtBorrower = RiskkServices.RadarLoanService.GetBorrowerCode(v_sBorrowerCode)
+        dtBorrower = FendarenServices.RadarLoanService.GetBorrowerCode(v_sBorrowerCode)
         ' Borrower details are filled only for an exact single match. Otherwise the previous
         ' values stay in the boxes.
         If dtBorrower.Rows.Count = 1 Then
@@ -186,7 +186,7 @@ Partial Public Class FormRLApplicationSdf
 
     Private Sub LoadSecAgent(ByVal v_sSecAgentCode As String)
         Dim dtSecAgent As New RS_RadarLoan.DSProLonBo.BoLonSecAgentSdfDataTable
-        dtSecAgent = RiskkServices.RadarLoanService.GetSecAgentCode(v_sSecAgentCode)
+        dtSecAgent = FendarenServices.RadarLoanService.GetSecAgentCode(v_sSecAgentCode)
         ' Agent details are filled only for an exact single match. Otherwise the previous values
         ' stay in the boxes.
         If dtSecAgent.Rows.Count = 1 Then
@@ -200,7 +200,7 @@ Partial Public Class FormRLApplicationSdf
     Private Sub SaveLoanApp()
         'Load Loan App Master records
         Dim dtLoanApp As New RS_RadarLoan.DSProLonBo.BoLonApplicationSdfDataTable
-        dtLoanApp = RiskkServices.RadarLoanService.GetLoanAppDetails(Me.txtLoanAccCode.Text)
+        dtLoanApp = FendarenServices.RadarLoanService.GetLoanAppDetails(Me.txtLoanAccCode.Text)
 
         Dim drLoanApp As RS_RadarLoan.DSProLonBo.BoLonApplicationSdfRow
         ' The key typed in the box decides whether this is an update. If the code already exists,
@@ -290,7 +290,7 @@ Partial Public Class FormRLApplicationSdf
         If dtCollateralMst.Rows.Count = 0 Then dtCollateralMst = Nothing
 
         'Update LoanApp and LoanCollateralMst records
-        RiskkServices.RadarLoanService.UpdateLonApp(dtLoanApp, True, Me.txtLoanAccCode.Text, dtCollateralMst)
+        FendarenServices.RadarLoanService.UpdateLonApp(dtLoanApp, True, Me.txtLoanAccCode.Text, dtCollateralMst)
 
         'Update succeeded
         MessageBox.Show(MYLanguage.Str_RecordSaved, MYLanguage.Hdr_RecordSaved, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -302,7 +302,7 @@ Partial Public Class FormRLApplicationSdf
 
     Private Sub LoadLoanApp()
         Dim dtLoanApp As New RS_RadarLoan.DSProLonBo.BoLonApplicationSdfDataTable
-        dtLoanApp = RiskkServices.RadarLoanService.GetLoanAppDetails(m_sLoanAccCode)
+        dtLoanApp = FendarenServices.RadarLoanService.GetLoanAppDetails(m_sLoanAccCode)
 
         ' Anything other than exactly one row throws, so an unknown code stops the form from
         ' loading.

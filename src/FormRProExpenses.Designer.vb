@@ -40,7 +40,7 @@ Partial Class FormRProExpenses
         Me.lblPaymentAmount = New DevExpress.XtraEditors.LabelControl()
         Me.TxtPaymentAmount = New DevExpress.XtraEditors.TextEdit()
         Me.lblCP = New DevExpress.XtraEditors.LabelControl()
-        Me.CmbCP = New RiskkControls.RiskkLookUpEdit()
+        Me.CmbCP = New FendarenControls.FendarenLookUpEdit()
         Me.lblPaymentExpiry = New DevExpress.XtraEditors.LabelControl()
         Me.CmbPaymentExpiry = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.lblFrequency = New DevExpress.XtraEditors.LabelControl()
@@ -50,7 +50,7 @@ Partial Class FormRProExpenses
         Me.lblNextPaymentFinalDueDate = New DevExpress.XtraEditors.LabelControl()
         Me.dtNextPaymentFinalDueDate = New DevExpress.XtraEditors.DateEdit()
         Me.lblExpenseType = New DevExpress.XtraEditors.LabelControl()
-        Me.CmbExpenseType = New RiskkControls.RiskkLookUpEdit()
+        Me.CmbExpenseType = New FendarenControls.FendarenLookUpEdit()
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.BtnSave = New DevExpress.XtraEditors.SimpleButton()
         Me.dvpExpenses = New DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider(Me.components)
@@ -414,7 +414,7 @@ Partial Class FormRProExpenses
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents BtnSave As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents lblExpenseType As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CmbExpenseType As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents CmbExpenseType As FendarenControls.FendarenLookUpEdit
     Friend WithEvents lblNextPaymentValueDate As DevExpress.XtraEditors.LabelControl
     Friend WithEvents dtNextPaymentValueDate As DevExpress.XtraEditors.DateEdit
     Friend WithEvents lblNextPaymentFinalDueDate As DevExpress.XtraEditors.LabelControl
@@ -424,7 +424,7 @@ Partial Class FormRProExpenses
     Friend WithEvents lblPaymentExpiry As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CmbPaymentExpiry As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents lblCP As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CmbCP As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents CmbCP As FendarenControls.FendarenLookUpEdit
     Friend WithEvents lblPaymentAmount As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TxtPaymentAmount As DevExpress.XtraEditors.TextEdit
     Friend WithEvents lblPropertyCode As DevExpress.XtraEditors.LabelControl

@@ -1,7 +1,7 @@
-Imports RiskkServiceRef
-Imports RiskkServiceRef.SecurityManager
-Imports RiskkServiceRef.RiskkServices
-Imports RiskkMultilingual
+Imports FendarenServiceRef
+Imports FendarenServiceRef.SecurityManager
+Imports FendarenServiceRef.FendarenServices
+Imports FendarenMultilingual
 
 ''' <summary>
 ''' Add/edit form for one property expense. An empty expense code means a new record; otherwise the
@@ -135,7 +135,7 @@ Public Class FormRProExpenses
                 ' The expense code is part of the lookup key, so it is locked while editing.
                 Me.CmbExpenseType.Enabled = False
                 Dim dt As New RS_RadarProperty.dsProProFo.aaProExpensesPdfDataTable
-                dt = RiskkServices.RadarPropertyService.GetaaProExpensesPdfByFundCode_StockCode_ExpenseCode(m_FundCode, m_PropertyCode, m_ExpensesCode)
+                dt = FendarenServices.RadarPropertyService.GetaaProExpensesPdfByFundCode_StockCode_ExpenseCode(m_FundCode, m_PropertyCode, m_ExpensesCode)
                 ' If no row matches, the editors stay blank.
                 If dt.Rows.Count > 0 Then
                     Me.dtNextPaymentValueDate.DateTime = dt(0).NextPaymentValueDate
@@ -167,7 +167,7 @@ Public Class FormRProExpenses
                 Else
                     ' The row is fetched again and row 0 is edited in place, so it must still
                     ' exist at save time.
-                    m_rentinDataTable = RiskkServices.RadarPropertyService.GetaaProExpensesPdfByFundCode_StockCode_ExpenseCode(m_FundCode, m_PropertyCode, m_ExpensesCode)
+                    m_rentinDataTable = FendarenServices.RadarPropertyService.GetaaProExpensesPdfByFundCode_StockCode_ExpenseCode(m_FundCode, m_PropertyCode, m_ExpensesCode)
                     m_rentinRow = m_rentinDataTable(0)
                 End If
                 m_rentinRow.qFundCode = m_FundCode
@@ -181,14 +181,14 @@ Public Class FormRProExpenses
                 m_rentinRow.qCPCode = Me.CmbCP.Text
                 m_rentinRow.PaymentAmount = CDec(Me.TxtPaymentAmount.Text)
                 ' Key-in time comes from the service, not the local clock.
-                m_rentinRow.KeyInDate = RiskkServices.UtilityService.g_dtSysNow()
+                m_rentinRow.KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
                 m_rentinRow.KeyInBy = CurrentUser.U_ID
 
                 If m_ExpensesCode = "" Then
                     ' Only a new row is added; a fetched row already belongs to its table.
                     m_rentinDataTable.Rows.Add(m_rentinRow)
                 End If
-                RiskkServices.RadarPropertyService.Update_aaProExpensesPdf(m_rentinDataTable)
+                FendarenServices.RadarPropertyService.Update_aaProExpensesPdf(m_rentinDataTable)
 
                 MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Save, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' The form closes only after the update returns without an exception.

@@ -1,4 +1,4 @@
-Imports RiskkControls
+Imports FendarenControls
 Imports ObreRo.ClsMain
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors

@@ -6,7 +6,7 @@ Imports DevExpress.XtraGauges.Core.Model
 Imports DevExpress.XtraGauges.Core.Drawing
 Imports GR = DevExpress.XtraGauges.Core
 Imports GT = DevExpress.XtraGauges.Core.Model
-Imports Fendaren_CommonLib.ExceptionManagement.ExceptionPolicy
+Imports ObreRo.ExceptionPolicy
 
 Partial Public Class FormUnitPricingRec
     Inherits DevExpress.XtraEditors.XtraForm

@@ -171,4 +171,95 @@ Partial Module ModClientUtility
 
     End Sub
 
+    ''' <summary>
+    ''' Fills a look-up editor (or a grid's look-up item) with the code table v_sTable names
+    ''' ("FUNDSDF", "CURRENCYSDF" ...), read from the application server. v_sKey is the text typed
+    ''' in the editor (a LIKE pattern, "%%" for all), ov_sCriteria the filter the code table takes
+    ''' (a condition, or the parent value of a child table such as the country of STATESDF),
+    ''' ov_sCol the fields to read, and ov_sColName and ov_sWidth the captions and widths of the
+    ''' columns shown, as SetCMB takes them.
+    ''' </summary>
+    Friend Sub QuickCMBLoad(ByVal v_sTable As String, ByVal v_ObjCMB As Object, Optional ByVal v_sKey As String = Nothing, Optional ByVal ov_sCriteria As String = Nothing, Optional ByVal ov_sCol As String = Nothing, Optional ByVal ov_sColName As String = Nothing, Optional ByVal ov_sWidth As String = Nothing, Optional ByVal o_iValMemberCol As Integer = 0, Optional ByVal o_iDispMemberCol As Integer = 0)
+        Try
+            Dim DS As DataSet = FendarenServiceRef.FendarenServices.UtilityService.QuickCMB(v_sTable, v_sKey, ov_sCriteria, ov_sCol)
+            Dim DTCol As DataTable = DS.Tables("QuickCMBColumn")
+            Dim arrCol As New List(Of String)
+            Dim arrColName As New List(Of String)
+            Dim i As Integer
+
+            ' Without a field list the code table's own shown columns are used. A field the code
+            ' table has no caption for is captioned with its name.
+            If ov_sCol = Nothing Then
+                For i = 0 To DTCol.Rows.Count - 1
+                    arrCol.Add(DTCol.Rows(i)("FieldName").ToString)
+                Next
+            Else
+                arrCol.AddRange(ov_sCol.Split("|"))
+            End If
+
+            If ov_sColName = Nothing Then
+                For Each sCol As String In arrCol
+                    Dim drCaption() As DataRow = DTCol.Select("FieldName = '" & Replace(sCol, "'", "''") & "'")
+                    If drCaption.Length > 0 Then
+                        arrColName.Add(drCaption(0)("Caption").ToString)
+                    Else
+                        arrColName.Add(sCol)
+                    End If
+                Next
+            Else
+                arrColName.AddRange(ov_sColName.Split("|"))
+            End If
+
+            ' Each shown column is 100 wide unless the caller gives the widths; BestFitColumns
+            ' then fits them to their captions.
+            If ov_sWidth = Nothing Then ov_sWidth = String.Join("|", Enumerable.Repeat("100", arrColName.Count))
+
+            If TypeOf v_ObjCMB Is DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit Then
+                ' A grid's in-place look-up holds its columns and list itself; the fields are read
+                ' as SetCMB reads them.
+                Dim RepLookUp As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit = v_ObjCMB
+                Dim arrWidth As String() = ov_sWidth.Split("|")
+                Dim arrField As String() = arrCol.Select(Function(sCol) sCol.Split("=")(0)).ToArray
+                RepLookUp.Columns.Clear()
+                For i = 0 To arrColName.Count - 1
+                    RepLookUp.Columns.Add(New LookUpColumnInfo(arrField(i), CType(arrWidth(i), Integer), arrColName(i)))
+                Next i
+                RepLookUp.ValueMember = arrField(o_iValMemberCol)
+                RepLookUp.DisplayMember = arrField(o_iDispMemberCol)
+                RepLookUp.DataSource = DS.Tables("QuickCMB")
+            Else
+                SetCMB(v_ObjCMB, DS.Tables("QuickCMB"), String.Join("|", arrCol), String.Join("|", arrColName), ov_sWidth, o_iValMemberCol, o_iDispMemberCol)
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Gives the text of the current language that a stored title or name stands for: the string
+    ''' property of MYLanguage with that name, in any case. Text that names none is returned as it is.
+    ''' </summary>
+    Friend Function ConvertDataLanguage(ByVal v_sText As String) As String
+        If v_sText = Nothing Then Return v_sText
+
+        Dim oProp As PropertyInfo = MYLanguage.GetType().GetProperty(v_sText.Trim, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.IgnoreCase)
+        If oProp IsNot Nothing AndAlso oProp.PropertyType Is GetType(String) AndAlso oProp.GetIndexParameters().Length = 0 Then
+            Return CStr(oProp.GetValue(MYLanguage, Nothing))
+        End If
+
+        Dim oField As FieldInfo = MYLanguage.GetType().GetField(v_sText.Trim, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.IgnoreCase)
+        If oField IsNot Nothing AndAlso oField.FieldType Is GetType(String) Then
+            Return CStr(oField.GetValue(MYLanguage))
+        End If
+
+        Return v_sText
+    End Function
+
+    ''' <summary>
+    ''' Shows a query result in the grid; the grid builds its columns from the table.
+    ''' </summary>
+    Friend Sub LoadGCResult(ByVal v_DT As DataTable, ByVal v_GC As GridControl)
+        v_GC.DataSource = v_DT
+    End Sub
+
 End Module

@@ -19,7 +19,7 @@ Partial Class UCCustodianList
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Me.GridUC1 = New FendarenControls.GridUC()
+        Me.GridUC1 = New GridUC()
         Me.SuspendLayout()
         '
         'GridUC1
@@ -42,6 +42,6 @@ Partial Class UCCustodianList
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents GridUC1 As FendarenControls.GridUC
+    Friend WithEvents GridUC1 As GridUC
 
 End Class

@@ -19,7 +19,7 @@ Partial Class UCPriceUploadList
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.GridUC1 = New FendarenControls.GridUC()
+        Me.GridUC1 = New GridUC()
         Me.SuspendLayout()
         '
         'GridUC1
@@ -42,5 +42,5 @@ Partial Class UCPriceUploadList
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents GridUC1 As FendarenControls.GridUC
+    Friend WithEvents GridUC1 As GridUC
 End Class

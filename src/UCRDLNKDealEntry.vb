@@ -1,4 +1,4 @@
-Imports RiskkServiceRef.Service
+Imports FendarenServiceRef.Service
 Imports System.ComponentModel
 Imports DevExpress.XtraVerticalGrid.Events
 Imports DevExpress.XtraPivotGrid

@@ -49,7 +49,7 @@ Partial Class UcRPSODEODScr
         Me.CmbCycle = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.LblProcess = New DevExpress.XtraEditors.LabelControl()
         Me.LblCycle = New DevExpress.XtraEditors.LabelControl()
-        Me.CmbProcessTypeID = New RiskkControls.RiskkLookUpEdit()
+        Me.CmbProcessTypeID = New FendarenControls.FendarenLookUpEdit()
         Me.DockPnCycleStatus = New DevExpress.XtraBars.Docking.DockPanel()
         Me.DockPnCycleStatus_Container = New DevExpress.XtraBars.Docking.ControlContainer()
         Me.PnCycleStatus = New DevExpress.XtraEditors.PanelControl()
@@ -956,7 +956,7 @@ Partial Class UcRPSODEODScr
     Friend WithEvents lblEOD As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lblBusinessDate As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LblProcessTypeID As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CmbProcessTypeID As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents CmbProcessTypeID As FendarenControls.FendarenLookUpEdit
     Friend WithEvents DvpAdHoc As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
     Friend WithEvents DockPnCycleStatus As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents DockPnCycleStatus_Container As DevExpress.XtraBars.Docking.ControlContainer

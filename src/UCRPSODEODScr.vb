@@ -1,10 +1,10 @@
-Imports RiskkControls.RiskkLookUpEdit
-Imports RiskkServiceRef
+Imports FendarenControls.FendarenLookUpEdit
+Imports FendarenServiceRef
 Imports CrystalDecisions.CrystalReports
 Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Drawing
 Imports System.ComponentModel
-Imports RiskkCommonLib
+Imports FendarenCommonLib
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 
@@ -71,7 +71,7 @@ Public Class UcRPSODEODScr
             End If
             'Rollout Price Download only to selected user 
             btnPriceDownload.Visible = False
-            Dim dtPermission As RS_Security.dsClSecurity.v_UserRolePermissionDataTable = RiskkServices.SecurityService.GetUserFormPermission(SecurityManager.CurrentUser.U_ID, "FormOnePortFolioMain")
+            Dim dtPermission As RS_Security.dsClSecurity.v_UserRolePermissionDataTable = FendarenServices.SecurityService.GetUserFormPermission(SecurityManager.CurrentUser.U_ID, "FormOnePortFolioMain")
             For count = 0 To dtPermission.Rows.Count - 1
                 If dtPermission(count).qItemID.Equals("BtnRPPriceDownload", StringComparison.OrdinalIgnoreCase) Then
                     btnPriceDownload.Visible = True
@@ -156,7 +156,7 @@ Public Class UcRPSODEODScr
             If bAdHoc = False Then
                 ' The lock is read per cycle index (0 for "Cycle 1") and blocks SOD and EOD, not
                 ' ad hoc runs.
-                If RiskkServices.UtilityService.GetDesc("EODLock", "_aaAAACycleSdf", "qCycle", CmbCycle.SelectedIndex.ToString) = "True" Then
+                If FendarenServices.UtilityService.GetDesc("EODLock", "_aaAAACycleSdf", "qCycle", CmbCycle.SelectedIndex.ToString) = "True" Then
                     XtraMessageBox.Show(MYLanguage.Str_EODCycleLock, MYLanguage.Hdr_Locked, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
@@ -193,7 +193,7 @@ Public Class UcRPSODEODScr
             ElseIf RadioGrpProcess.EditValue = "EOD" Then
                 ' When AutoSettleALLProduct is set, settlement cannot be skipped. The toggle's
                 ' visibility is left as it was.
-                If CBool(RiskkServices.UtilityService.GetCompanySetting("AutoSettleALLProduct")) Then 'Auto settle all product set to True
+                If CBool(FendarenServices.UtilityService.GetCompanySetting("AutoSettleALLProduct")) Then 'Auto settle all product set to True
                     Me.ChkSkip.Enabled = False
                     Me.ChkSkip.Text = MainMdl.MYLanguage.Str_SkipSettlement
                 Else
@@ -262,7 +262,7 @@ Public Class UcRPSODEODScr
         Try
             Dim iCycle As Integer = CmbCycle.SelectedIndex
             Dim TrgtEOD As New FormTargetEOD(iCycle)
-            If RiskkServices.UtilityService.GetDesc("EODLock", "_aaAAACycleSdf", "qCycle", CmbCycle.SelectedIndex.ToString) = "True" Then
+            If FendarenServices.UtilityService.GetDesc("EODLock", "_aaAAACycleSdf", "qCycle", CmbCycle.SelectedIndex.ToString) = "True" Then
                 XtraMessageBox.Show(MYLanguage.Str_EODCycleLock, MYLanguage.Hdr_Locked, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -304,7 +304,7 @@ Public Class UcRPSODEODScr
             Dim dtAuditLog As New RS_Common.dsSDFGeneral.aaAAAAuditLogDataTable
             ' The last-run label reflects the latest CYBERBOS audit entry for the current business
             ' date. The import below writes that entry.
-            dtAuditLog = RiskkServices.CommonService.GetAuditLogLastCyberBOS(RiskkServices.UtilityService.GetBoBizDate())
+            dtAuditLog = FendarenServices.CommonService.GetAuditLogLastCyberBOS(FendarenServices.UtilityService.GetBoBizDate())
             If dtAuditLog.Rows.Count > 0 Then
                 LblCustLastRunTime.Text = dtAuditLog(0).ActionDate
                 LblCustLastRunTime.ForeColor = Color.Green
@@ -328,7 +328,7 @@ Public Class UcRPSODEODScr
                 If v_bSkipAutoDetermineRadioButton = True Then
                     ' Setting EditValue to a different item raises SelectedIndexChanged. That
                     ' handler calls back here with False, so it does not set the radio again.
-                    RadioGrpProcess.EditValue = RiskkServices.SDFSODEODService.GetCurrentSeqRootScriptIDByCycle(v_iCycle)
+                    RadioGrpProcess.EditValue = FendarenServices.SDFSODEODService.GetCurrentSeqRootScriptIDByCycle(v_iCycle)
                     LoadGrid()
                 End If
             Else
@@ -340,7 +340,7 @@ Public Class UcRPSODEODScr
             Dim iSeq As Integer = 0
             Dim iTot As Integer = 0
 
-            RiskkServices.SDFSODEODService.GetCycleInfoByCycleRootScriptID(v_iCycle, RadioGrpProcess.EditValue, lblBusinessDate.Text, lblCurSeq.Text, iSeq, iTot, lblDesc.Text, lblEOD.Text)
+            FendarenServices.SDFSODEODService.GetCycleInfoByCycleRootScriptID(v_iCycle, RadioGrpProcess.EditValue, lblBusinessDate.Text, lblCurSeq.Text, iSeq, iTot, lblDesc.Text, lblEOD.Text)
 
             If (iSeq <> 0 And iTot <> 0) Then
                 ' The cycle progress is a whole percentage. For example, 3 of 8 gives 37.5, which
@@ -366,7 +366,7 @@ Public Class UcRPSODEODScr
             If sSODEOD = "SOD" Or sSODEOD = "EOD" Then
                 If v_bLoadGrid Then
                     Dim dtSeq As New RS_SDFSODEOD.dsSDFSODEOD.sp_GetCycleScriptListByCycleRootScriptIDDataTable
-                    dtSeq = RiskkServices.SDFSODEODService.GetCycleScriptListByCycleRootScriptID(CmbCycle.SelectedIndex, sSODEOD)
+                    dtSeq = FendarenServices.SDFSODEODService.GetCycleScriptListByCycleRootScriptID(CmbCycle.SelectedIndex, sSODEOD)
 
                     ' These names match the FieldNames of the progress, message and check columns
                     ' in the grid. They must stay in step with the designer.
@@ -391,7 +391,7 @@ Public Class UcRPSODEODScr
             ElseIf sSODEOD = "ADHOC" Then
                 If v_bLoadGrid Then
                     Dim dtSeq As New RS_SDFSODEOD.dsSDFSODEOD.pBoAAASODEODAdHocSdfDataTable
-                    dtSeq = RiskkServices.SDFSODEODService.GetAdHocSODEODListByProcessID(CmbProcessTypeID.EditValue)
+                    dtSeq = FendarenServices.SDFSODEODService.GetAdHocSODEODListByProcessID(CmbProcessTypeID.EditValue)
                     dtSeq.Columns.Add(New DataColumn("col_Status", GetType(String)))
                     dtSeq.Columns.Add(New DataColumn("col_Message", GetType(String)))
                     dtSeq.Columns.Add(New DataColumn("Col_Completed", GetType(Boolean)))
@@ -407,7 +407,7 @@ Public Class UcRPSODEODScr
             End If
             Dim dtPrice As DataTable
 
-            dtPrice = RiskkServices.SDFSODEODService.GetAllPriceUploadList(CmbCycle.SelectedIndex)
+            dtPrice = FendarenServices.SDFSODEODService.GetAllPriceUploadList(CmbCycle.SelectedIndex)
             Dim progress As DataColumn = New DataColumn("Progress", GetType(Integer))
             dtPrice.Columns.Add(progress)
             Dim bState As DataColumn = New DataColumn("Select", GetType(Boolean))
@@ -432,7 +432,7 @@ Public Class UcRPSODEODScr
             iCycle = CmbCycle.SelectedIndex
             sEOD = ""
 
-            dtAutoSeq = RiskkServices.SDFSODEODService.GetScriptByCycleNRootID(iCycle, sEOD)
+            dtAutoSeq = FendarenServices.SDFSODEODService.GetScriptByCycleNRootID(iCycle, sEOD)
 
             dtAutoSeq.Columns.Add("col_Status").DefaultValue = False
             dtAutoSeq.Columns.Add("col_Message")
@@ -440,7 +440,7 @@ Public Class UcRPSODEODScr
             GridSeq.DataSource = dtAutoSeq
             Dim dtPrice As DataTable
 
-            dtPrice = RiskkServices.SDFSODEODService.GetAllPriceUploadList(iCycle)
+            dtPrice = FendarenServices.SDFSODEODService.GetAllPriceUploadList(iCycle)
             Dim progress As DataColumn = New DataColumn("Progress", GetType(Integer))
             dtPrice.Columns.Add(progress)
             Dim bState As DataColumn = New DataColumn("Select", GetType(Boolean))
@@ -465,7 +465,7 @@ Public Class UcRPSODEODScr
                 ' Ad hoc runs pass bResult as False and send the process type's SODEODFlag to each
                 ' script. The flag is converted from text to Integer.
                 bResult = False
-                iAdHocCache = RiskkServices.UtilityService.GetDesc("SODEODFlag", "BoAAASODEODProcessTypeSdf", "qProcessTypeID", CmbProcessTypeID.EditValue.ToString)
+                iAdHocCache = FendarenServices.UtilityService.GetDesc("SODEODFlag", "BoAAASODEODProcessTypeSdf", "qProcessTypeID", CmbProcessTypeID.EditValue.ToString)
             End If
             ' With the default argument, the SODEOD screen resets the radio to the process the
             ' server reports for the cycle and rebuilds the grid. The run therefore follows the
@@ -475,33 +475,33 @@ Public Class UcRPSODEODScr
             ListWarning.Items.Clear() 'Remove last run warning
 
             ' The second argument is False only for SOD; EOD and ADHOC both pass True.
-            If RiskkServices.SDFSODEODService.CycleSODCheck(CmbCycle.SelectedIndex, IIf(RadioGrpProcess.EditValue.ToString = "SOD", False, True), sErrMsg) Then
+            If FendarenServices.SDFSODEODService.CycleSODCheck(CmbCycle.SelectedIndex, IIf(RadioGrpProcess.EditValue.ToString = "SOD", False, True), sErrMsg) Then
                 If RadioGrpProcess.EditValue.ToString = "SOD" Then
                     ' A SOD run restarts the cycle's sequence at 1 on the server before the
                     ' scripts execute.
-                    RiskkServices.SDFSODEODService.UpdateSODSequenceTo1(CmbCycle.SelectedIndex)
+                    FendarenServices.SDFSODEODService.UpdateSODSequenceTo1(CmbCycle.SelectedIndex)
                 End If
 
                 If RadioGrpProcess.EditValue.ToString <> "ADHOC" Then
-                    RiskkServices.CommonService.AddProcessLog("SODEOD", 0, RadioGrpProcess.EditValue.ToString + " Started for " + CmbCycle.Text, "SODEOD")
+                    FendarenServices.CommonService.AddProcessLog("SODEOD", 0, RadioGrpProcess.EditValue.ToString + " Started for " + CmbCycle.Text, "SODEOD")
                 Else
                     Dim dtSODEODProcess As New RS_SDFSODEOD.dsSDFSODEOD.BoAAASODEODProcessTypeSdfDataTable
-                    dtSODEODProcess = RiskkServices.SDFSODEODService.GetSODEODProcessTypeDesc(CmbProcessTypeID.EditValue.ToString)
+                    dtSODEODProcess = FendarenServices.SDFSODEODService.GetSODEODProcessTypeDesc(CmbProcessTypeID.EditValue.ToString)
                     ' An ad hoc process type with no setup row is rejected before any script runs.
                     If dtSODEODProcess.Rows.Count = 0 Then
                         XtraMessageBox.Show("Unable to get SOD EOD Flag for Ad Hoc Process: " + RadioGrpProcess.EditValue.ToString, "Unable to Proceed SOD|EOD", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         EnableControl(True)
                         Exit Sub
                     End If
-                    RiskkServices.CommonService.AddProcessLog("AHDOCSODEOD", 0, RadioGrpProcess.EditValue.ToString + "SODEOD Started for " + CmbCycle.Text, "AHDOCSOEOD")
+                    FendarenServices.CommonService.AddProcessLog("AHDOCSODEOD", 0, RadioGrpProcess.EditValue.ToString + "SODEOD Started for " + CmbCycle.Text, "AHDOCSOEOD")
                 End If
 
                 'Initialize Omnibus group for EOD
                 If RadioGrpProcess.EditValue.ToString = "EOD" Then
                     ' Settle bank accounts are updated only for EOD and only when the company
                     ' setting OmnibusGrpException is true.
-                    If CBool(RiskkServices.UtilityService.GetCompanySetting("OmnibusGrpException")) Then
-                        RiskkServices.ProcessingService.UpdateSettleBankAcc()
+                    If CBool(FendarenServices.UtilityService.GetCompanySetting("OmnibusGrpException")) Then
+                        FendarenServices.ProcessingService.UpdateSettleBankAcc()
                     End If
                 End If
 
@@ -521,7 +521,7 @@ Public Class UcRPSODEODScr
                         ' label reads 99. The date shown comes from GetWeekDay applied to the
                         ' business date label.
                         If CInt(row("SequenceNo")) = 1 And lblCurSeq.Text = 99 Then
-                            If XtraMessageBox.Show("Confirm Start Of Day for " + CmbCycle.Text + " (" + RiskkServices.UtilityService.GetWeekDay(lblBusinessDate.Text, 1).ToShortDateString + ")?", "Start Of Day", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+                            If XtraMessageBox.Show("Confirm Start Of Day for " + CmbCycle.Text + " (" + FendarenServices.UtilityService.GetWeekDay(lblBusinessDate.Text, 1).ToShortDateString + ")?", "Start Of Day", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                                 bSkipALL = False
                                 Exit For
                             End If
@@ -536,7 +536,7 @@ Public Class UcRPSODEODScr
                             ' Only this script triggers the pending pool allocation check.
                             ' Answering No stops the whole run, and no completion message or log
                             ' follows.
-                            Dim iCount As Integer = RiskkServices.RadarStockService.CheckPendingPoolAllocationCount()
+                            Dim iCount As Integer = FendarenServices.RadarStockService.CheckPendingPoolAllocationCount()
 
                             If iCount > 0 Then
                                 'confirm start of run
@@ -548,7 +548,7 @@ Public Class UcRPSODEODScr
                         End If
 
                         'Execute Scripts
-                        If RiskkServices.ProcessingService.ExecFunction(row("qScriptID").ToString, CmbCycle.SelectedIndex, sMsg, sResult, sEODWarnMsg, ChkSkip.Checked, bResult, iAdHocCache, sEOD_WrnMsg, ChkSkip2.Checked) = True Then
+                        If FendarenServices.ProcessingService.ExecFunction(row("qScriptID").ToString, CmbCycle.SelectedIndex, sMsg, sResult, sEODWarnMsg, ChkSkip.Checked, bResult, iAdHocCache, sEOD_WrnMsg, ChkSkip2.Checked) = True Then
                             ' A True result marks the row done. On failure, sResult carries the
                             ' error, the row keeps its incomplete state, and the loop stops after
                             ' warnings are recorded.
@@ -584,18 +584,18 @@ Public Class UcRPSODEODScr
                 If bSkipALL Then
                     If RadioGrpProcess.EditValue.ToString = "SOD" Then
                         XtraMessageBox.Show("Start Of Day Completed", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        RiskkServices.CommonService.AddProcessLog("SODEOD", 0, RadioGrpProcess.EditValue.ToString + " Completed for " + CmbCycle.Text, "SODEOD")
+                        FendarenServices.CommonService.AddProcessLog("SODEOD", 0, RadioGrpProcess.EditValue.ToString + " Completed for " + CmbCycle.Text, "SODEOD")
                     ElseIf RadioGrpProcess.EditValue.ToString = "EOD" Then
                         ' EOD is finalized only after this confirmation, which also shows the
                         ' warnings collected from every script. Answering No skips UpdateSODEOD
                         ' and the completion log.
                         If XtraMessageBox.Show("Confirm End Of Day for " + CmbCycle.Text + " (" + lblBusinessDate.Text + ")?" + vbNewLine + sEOD_WrnMsg, "End Of Day", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                            RiskkServices.ProcessingService.UpdateSODEOD(RadioGrpProcess.EditValue.ToString, CmbCycle.SelectedIndex) 'Force set EOD FALSE
-                            RiskkServices.CommonService.AddProcessLog("SODEOD", 0, RadioGrpProcess.EditValue.ToString + " Completed for " + CmbCycle.Text, "SODEOD")
+                            FendarenServices.ProcessingService.UpdateSODEOD(RadioGrpProcess.EditValue.ToString, CmbCycle.SelectedIndex) 'Force set EOD FALSE
+                            FendarenServices.CommonService.AddProcessLog("SODEOD", 0, RadioGrpProcess.EditValue.ToString + " Completed for " + CmbCycle.Text, "SODEOD")
                         End If
                     ElseIf RadioGrpProcess.EditValue.ToString = "ADHOC" Then
                         XtraMessageBox.Show("ADHOC SODOED Completed", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        RiskkServices.CommonService.AddProcessLog("AHDOCSODEOD", 0, RadioGrpProcess.EditValue.ToString + "SODEOD Completed for " + CmbCycle.Text, "AHDOCSOEOD")
+                        FendarenServices.CommonService.AddProcessLog("AHDOCSODEOD", 0, RadioGrpProcess.EditValue.ToString + "SODEOD Completed for " + CmbCycle.Text, "AHDOCSOEOD")
                     End If
 
 
@@ -700,7 +700,7 @@ Public Class UcRPSODEODScr
                 End Select
 
                 'Insert Warning to SODEODExcp
-                RiskkServices.SettingService.AddSODEODExcp("", v_sScriptID.ToUpper, v_sRtnWarning)
+                FendarenServices.SettingService.AddSODEODExcp("", v_sScriptID.ToUpper, v_sRtnWarning)
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -721,8 +721,8 @@ Public Class UcRPSODEODScr
         Dim v_Report As CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
 
-            Dim authServer As String = RiskkServices.UtilityService.GetCompanySetting("WebUrlAuthenticationServer")
-            Dim webviewerServer As String = RiskkServices.UtilityService.GetCompanySetting("WebUrlCrystalReportWebViewer")
+            Dim authServer As String = FendarenServices.UtilityService.GetCompanySetting("WebUrlAuthenticationServer")
+            Dim webviewerServer As String = FendarenServices.UtilityService.GetCompanySetting("WebUrlCrystalReportWebViewer")
 
             ' The web viewer is used only when both URL settings are non-empty and not "0";
             ' otherwise the report is previewed in-process.
@@ -809,7 +809,7 @@ Public Class UcRPSODEODScr
             SplashScreenManager.CloseForm(False)
             SplashScreenManager.ShowForm(Me, GetType(FormProcessing), False, False)
             Threading.Thread.Sleep(300)
-            sErrorMsg = RiskkServices.ProcessingService.ImportMIDENOCustodianTxtByCycle(CmbCycle.SelectedIndex, sSuccessMsg)
+            sErrorMsg = FendarenServices.ProcessingService.ImportMIDENOCustodianTxtByCycle(CmbCycle.SelectedIndex, sSuccessMsg)
             SplashScreenManager.CloseForm(False)
             ' A non-empty return means the import failed, and no audit entry is written.
             If sErrorMsg.Length > 0 Then
@@ -818,7 +818,7 @@ Public Class UcRPSODEODScr
             Else
                 XtraMessageBox.Show(sSuccessMsg + "All data for selected cycle has been successfully imported and processed.", MainMdl.MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' This entry is the one Init reads for the last-run label.
-                RiskkServices.CommonService.AuditLogManual("INSERT", "-", "-", "CYBERBOS", SecurityManager.CurrentUser.U_ID, GetIPAddress())
+                FendarenServices.CommonService.AuditLogManual("INSERT", "-", "-", "CYBERBOS", SecurityManager.CurrentUser.U_ID, GetIPAddress())
                 ' Init refreshes the last-run label, but it also resets the cycle to index 0 and
                 ' clears warnings and the process type.
                 Init()

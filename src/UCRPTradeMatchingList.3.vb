@@ -84,7 +84,7 @@ Partial Public Class UCRPTradeMatchingList
         Catch ex As Exception
             ' The exception is rethrown only when the policy returns True; otherwise the method
             ' returns normally.
-            If FendarenCommonLib.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -97,7 +97,7 @@ Partial Public Class UCRPTradeMatchingList
             GridMatchedTrade.DataSource = dtFoCTMPositionTrn
             GridViewMatchedTrade.BestFitColumns()
         Catch ex As Exception
-            If FendarenCommonLib.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -115,7 +115,7 @@ Partial Public Class UCRPTradeMatchingList
             Return v_iTotalRecord
         Catch ex As Exception
             ' If the exception is not rethrown, the function returns 0.
-            If FendarenCommonLib.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -198,7 +198,7 @@ Partial Public Class UCRPTradeMatchingList
         Try
             LoadBrokerStatus()
         Catch ex As Exception
-            If FendarenCommonLib.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try

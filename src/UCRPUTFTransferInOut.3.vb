@@ -79,7 +79,7 @@ Partial Public Class UcRPUTFTransferInOut
         Catch ex As Exception
             ' The error is rethrown only when the policy asks for it. Otherwise it is handled
             ' here and the screen stays open.
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -126,7 +126,7 @@ Partial Public Class UcRPUTFTransferInOut
             ChkTransferTo.Checked = False
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -154,7 +154,7 @@ Partial Public Class UcRPUTFTransferInOut
             txtRemarks.Text = ""
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -204,7 +204,7 @@ Partial Public Class UcRPUTFTransferInOut
             End Select
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -218,7 +218,7 @@ Partial Public Class UcRPUTFTransferInOut
                 sender.ShowPopup()
             End If
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -232,7 +232,7 @@ Partial Public Class UcRPUTFTransferInOut
                 sender.ShowPopup()
             End If
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -258,7 +258,7 @@ Partial Public Class UcRPUTFTransferInOut
             FendarenServiceRef.FendarenServices.UtilityService.GetExchangeRate(date1, fundCcy, stockCcy, 1, "T", 1, "", "", FXSource)
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -275,7 +275,7 @@ Partial Public Class UcRPUTFTransferInOut
             End If
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -304,7 +304,7 @@ Partial Public Class UcRPUTFTransferInOut
             dtTransferData.Columns.Add("ExcludeCost", GetType(Boolean))
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -406,7 +406,7 @@ Partial Public Class UcRPUTFTransferInOut
             GridView2.SelectAll()
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -431,7 +431,7 @@ Partial Public Class UcRPUTFTransferInOut
             End If
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -460,7 +460,7 @@ Partial Public Class UcRPUTFTransferInOut
             End Try
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -510,7 +510,7 @@ Partial Public Class UcRPUTFTransferInOut
             End If
 
         Catch ex As Exception
-            If FendarenMessageHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try

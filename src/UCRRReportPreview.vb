@@ -11,8 +11,8 @@ Imports Newtonsoft.Json.Linq
 Imports PdfSharp.Pdf
 Imports PdfSharp.Pdf.IO
 Imports PdfSharp.Pdf.Security
-Imports RiskkMultilingual
-Imports RiskkServiceRef
+Imports FendarenMultilingual
+Imports FendarenServiceRef
 Imports System.IO
 Imports System.Threading
 Imports CrystalDecisions.Windows.Forms
@@ -26,7 +26,7 @@ Public Class UCRRReportPreview
 	''' <summary>
 	''' Read once when the control is created.
 	''' </summary>
-	Private baseRptPath As String = RiskkServiceRef.RiskkServices.UtilityService.GetCompanySetting("CrystalReportPath")
+	Private baseRptPath As String = FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath")
     ''' <summary>
     ''' The parameter controls from FormRRAutoParam, in report order. They are the single source of
     ''' parameter values for display, refresh, email, download and password generation.
@@ -194,7 +194,7 @@ Public Class UCRRReportPreview
                 RptPath = ov_SRptPath
             End If
 
-            asSystemDsnConnection = RiskkServices.RadarReportService.GetConnectionInfo
+            asSystemDsnConnection = FendarenServices.RadarReportService.GetConnectionInfo
             ' Joined by plain concatenation, so the separator must come from baseRptPath or from
             ' RptPath.
             Dim pathWhole = baseRptPath & RptPath
@@ -276,8 +276,8 @@ Public Class UCRRReportPreview
     ''' </summary>
     Public Sub SetDBLogonForReport(ByVal myConnectionInfo As CrystalDecisions.Shared.ConnectionInfo, ByVal myReportDocument As CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Dim myTables As CrystalDecisions.CrystalReports.Engine.Tables = myReportDocument.Database.Tables
-        Dim dsRadarRep As New RiskkServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptDataDependencyListDataTable
-        Dim dsReportDepedent As New RiskkServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptDataDependencyListDataTable
+        Dim dsRadarRep As New FendarenServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptDataDependencyListDataTable
+        Dim dsReportDepedent As New FendarenServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptDataDependencyListDataTable
         For Each myTable As CrystalDecisions.CrystalReports.Engine.Table In myTables
 
             Dim myTableLogonInfo As TableLogOnInfo = myTable.LogOnInfo
@@ -290,7 +290,7 @@ Public Class UCRRReportPreview
                     ' The ";1" suffix of a stored-procedure table name is removed before lookup.
                     ' VB Replace is case-sensitive by default, so only a lower-case ".rpt" is
                     ' stripped from RptPath. The service is called once per matching table.
-                    If RiskkServices.RadarReportService.GetRptDataDependencyList(Replace(RptPath, ".rpt", ""), Replace(myTable.Name, ";1", "")).Count < 1 Then
+                    If FendarenServices.RadarReportService.GetRptDataDependencyList(Replace(RptPath, ".rpt", ""), Replace(myTable.Name, ";1", "")).Count < 1 Then
                         ' RptPath is the main report's path, so procedures found in subreports are
                         ' recorded under the main report's name.
                         dsRadarRep.AddaaAAARptDataDependencyListRow(Replace(RptPath, ".rpt", ""), Replace(myTable.Name, ";1", ""))
@@ -299,7 +299,7 @@ Public Class UCRRReportPreview
             End If
         Next
         If dsRadarRep.Rows.Count > 0 Then
-            RiskkServices.RadarReportService.ReportTrackAsync("EDIT", dsRadarRep)
+            FendarenServices.RadarReportService.ReportTrackAsync("EDIT", dsRadarRep)
         End If
     End Sub
 
@@ -1001,7 +1001,7 @@ Public Class UCRRReportPreview
         Dim catalog As String = ""
         Dim userId As String = ""
         Dim password As String = ""
-        Dim connection = RiskkServices.RadarReportService.GetConnectionInfo
+        Dim connection = FendarenServices.RadarReportService.GetConnectionInfo
 
         For Each part In connection
             If String.IsNullOrWhiteSpace(part) Then Continue For
@@ -1295,7 +1295,7 @@ Public Class UCRRReportPreview
         Try
             Dim Data_SdfExport As New RS_RadarReport.dsSDFGeneral.aaAAARepWizSdfDataTable
 
-            Data_SdfExport = RiskkServices.RadarReportService.GetReportWizardRecord(sRptID)
+            Data_SdfExport = FendarenServices.RadarReportService.GetReportWizardRecord(sRptID)
 
             Dim row_SdfExport As RS_RadarReport.dsSDFGeneral.aaAAARepWizSdfRow
 
@@ -1318,7 +1318,7 @@ Public Class UCRRReportPreview
         Try
             Dim Data_SdfExport As New RS_RadarReport.dsSDFGeneral.aaAAARepWizSdfDataTable
 
-            Data_SdfExport = RiskkServices.RadarReportService.GetReportWizardRecord(sRptID)
+            Data_SdfExport = FendarenServices.RadarReportService.GetReportWizardRecord(sRptID)
 
             Dim row_SdfExport As RS_RadarReport.dsSDFGeneral.aaAAARepWizSdfRow
 
@@ -1410,7 +1410,7 @@ Public Class UCRRReportPreview
         Try
             Dim DsaaAAARepWizSdfVal As New RS_RadarReport.dsSDFGeneral.aaAAARepWizSdfDataTable
 
-            DsaaAAARepWizSdfVal = RiskkServices.RadarReportService.GetReportWizardRecord(sRptID)
+            DsaaAAARepWizSdfVal = FendarenServices.RadarReportService.GetReportWizardRecord(sRptID)
 
             Dim rowaaAAARepWiz As RS_RadarReport.dsSDFGeneral.aaAAARepWizSdfRow
 

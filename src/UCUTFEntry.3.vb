@@ -375,29 +375,29 @@ Partial Public Class UcUTFEntry
                 ' stops it loading. Unknown names load nothing.
                 Select Case v_ObjCmb.Name
                     Case "cmbFundCode"
-                        Common.ModClientUtility.QuickCMBLoad("UTFSECURITYSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("UTFSECURITYSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbAgentCode"
-                        Common.ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbAccountCode"
-                        Common.ModClientUtility.QuickCMBLoad("UTFFUNDSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("UTFFUNDSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbEFundCode"
-                        Common.ModClientUtility.QuickCMBLoad("UTFSECURITYSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("UTFSECURITYSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbEAgentCode"
-                        Common.ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbEAccountCode"
-                        Common.ModClientUtility.QuickCMBLoad("FUNDSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("FUNDSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbCampaignCode"
-                        Common.ModClientUtility.QuickCMBLoad("CAMPAIGNSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 1)
+                        ModClientUtility.QuickCMBLoad("CAMPAIGNSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 1)
                     Case "cmbBankAccNo"
                         ' Single quotes in the account code are doubled so the filter text stays
                         ' valid.
-                        Common.ModClientUtility.QuickCMBLoad("UTF_BANKACCNO", v_ObjCmb, v_sKey, "B.qFundCode = '" & Replace(sAccountcode, "'", "''") & "'", Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("UTF_BANKACCNO", v_ObjCmb, v_sKey, "B.qFundCode = '" & Replace(sAccountcode, "'", "''") & "'", Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbSettleMethod"
-                        Common.ModClientUtility.QuickCMBLoad("UTFATTRIBUTESDF", v_ObjCmb, v_sKey, "AttributeCode = 'SettleMethod'", Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("UTFATTRIBUTESDF", v_ObjCmb, v_sKey, "AttributeCode = 'SettleMethod'", Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbPRSContributeType"
-                        Common.ModClientUtility.QuickCMBLoad("UTFATTRIBUTESDF", v_ObjCmb, v_sKey, "AttributeCode = 'PRSContribType'", Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("UTFATTRIBUTESDF", v_ObjCmb, v_sKey, "AttributeCode = 'PRSContribType'", Nothing, Nothing, Nothing, 0, 0)
                     Case "cmbCPCode"
-                        Common.ModClientUtility.QuickCMBLoad("COUNTERPARTYSDF_FULL", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        ModClientUtility.QuickCMBLoad("COUNTERPARTYSDF_FULL", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
                 End Select
 
             End With

@@ -3,11 +3,11 @@ Imports DevExpress.Pdf
 Imports DevExpress.XtraCharts.Designer.Native
 Imports DevExpress.XtraEditors.DXErrorProvider
 Imports Newtonsoft.Json
-Imports RiskkServiceRef.RS_Holding
-Imports RiskkServiceRef.RS_RadarPortFolio.DsProGenBo
-Imports RiskkServiceRef.RS_RadarPortFolio.DsProGenFo
-Imports RiskkServiceRef.RS_SDFBond.dsSDFBond
-Imports RiskkServiceRef.RS_SDFUser
+Imports FendarenServiceRef.RS_Holding
+Imports FendarenServiceRef.RS_RadarPortFolio.DsProGenBo
+Imports FendarenServiceRef.RS_RadarPortFolio.DsProGenFo
+Imports FendarenServiceRef.RS_SDFBond.dsSDFBond
+Imports FendarenServiceRef.RS_SDFUser
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class UcRBBondTransaction
@@ -37,15 +37,15 @@ Partial Public Class UcRBBondTransaction
     ''' </summary>
     Dim dtLCDMin, dtLCDMax, dtNCDMin, dtNCDMax, dtIssueDate As Date
 
-    Private DTBndStock As RiskkServiceRef.RS_SDFBond.dsSDFBond.pvaaBndSecurityWithBndTypePdfDataTable
+    Private DTBndStock As FendarenServiceRef.RS_SDFBond.dsSDFBond.pvaaBndSecurityWithBndTypePdfDataTable
 
     Dim bWSFlag As Boolean
 
     ''' <summary>
     ''' This is Nothing until assigned.
     ''' </summary>
-    Private DTHolding As RiskkServiceRef.RS_RadarPortFolio.DsProGenBo.BoAAAPositionMstHstDataTable
+    Private DTHolding As FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.BoAAAPositionMstHstDataTable
 
-    Private DTSIFlag As RiskkServiceRef.RS_RadarPortFolio.DsProGenFo.SELDALIX_MstClient_GetSIDataTable
+    Private DTSIFlag As FendarenServiceRef.RS_RadarPortFolio.DsProGenFo.SELDALIX_MstClient_GetSIDataTable
 
 End Class

@@ -3,7 +3,7 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Views.Grid
 Imports FendarenCommonLib.MultiLingualResource
-Imports FendarenCommonLib.PolicyRepository.ExceptionPolicy
+Imports ObreRo.ExceptionPolicy
 Imports FendarenServiceRef
 
 Partial Public Class UcRCFoCashPlacementEdit

@@ -59,11 +59,11 @@ Partial Class UcRDFWDRollover
         Me.grpFilter = New DevExpress.XtraEditors.GroupControl()
         Me.chkValCode = New DevExpress.XtraEditors.CheckEdit()
         Me.btnRefreshVeto = New DevExpress.XtraEditors.SimpleButton()
-        Me.cmbCycle = New RiskkControls.RiskkLookUpEdit()
+        Me.cmbCycle = New FendarenControls.FendarenLookUpEdit()
         Me.lblCycle = New DevExpress.XtraEditors.LabelControl()
         Me.btnUpdSettleAmt = New DevExpress.XtraEditors.SimpleButton()
         Me.btnDLMaturity = New DevExpress.XtraEditors.SimpleButton()
-        Me.cmbFundCode = New RiskkControls.RiskkLookUpEdit()
+        Me.cmbFundCode = New FendarenControls.FendarenLookUpEdit()
         Me.lblFundCode = New DevExpress.XtraEditors.LabelControl()
         Me.grpFWDRollover = New DevExpress.XtraEditors.GroupControl()
         Me.gcFWDRoll = New DevExpress.XtraGrid.GridControl()
@@ -894,7 +894,7 @@ Partial Class UcRDFWDRollover
     End Sub
 
     Friend WithEvents grpFilter As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents cmbFundCode As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents cmbFundCode As FendarenControls.FendarenLookUpEdit
     Friend WithEvents lblFundCode As DevExpress.XtraEditors.LabelControl
     Friend WithEvents grpFWDRollover As DevExpress.XtraEditors.GroupControl
     Friend WithEvents gcFWDRoll As DevExpress.XtraGrid.GridControl
@@ -931,7 +931,7 @@ Partial Class UcRDFWDRollover
     Friend WithEvents gccFWDPrice As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
     Friend WithEvents gccSettleAmt As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
     Friend WithEvents btnUpdSettleAmt As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents cmbCycle As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents cmbCycle As FendarenControls.FendarenLookUpEdit
     Friend WithEvents lblCycle As DevExpress.XtraEditors.LabelControl
     Friend WithEvents gccVeto As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
     Friend WithEvents gccVetoErr As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn

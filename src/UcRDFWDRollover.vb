@@ -1,24 +1,24 @@
 Option Explicit On
-Imports RiskkControls
-Imports RiskkServiceRef
+Imports FendarenControls
+Imports FendarenServiceRef
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraEditors.Repository
-Imports RiskkControls.ModClientUtility
+Imports FendarenControls.ModClientUtility
 
 Public Class UcRDFWDRollover
     '   UI for Trading module - Getting Forward Amount/ Forward Contracts for Existing Hedge with different Currencies
 
     Inherits DevExpress.XtraEditors.XtraUserControl
-    Private DTFWDRoll As New RiskkServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable
+    Private DTFWDRoll As New FendarenServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable
     ''' <summary>
     ''' Both values are read once at construction. The country ID is what GetWorkDay uses when
     ''' rolling dates.
     ''' </summary>
-    Private sGlobalCurrency As String = RiskkServices.UtilityService.GetCompanySetting("GlobalCurrency")
-    Private sGlobalCountryID As String = RiskkServiceRef.RiskkServices.UtilityService.GetDesc("qCountryID", "aaAAACurrencySdf", "qCurrencyCode", sGlobalCurrency, "")
+    Private sGlobalCurrency As String = FendarenServices.UtilityService.GetCompanySetting("GlobalCurrency")
+    Private sGlobalCountryID As String = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAACurrencySdf", "qCurrencyCode", sGlobalCurrency, "")
     ''' <summary>
     ''' VarFOField lists columns locked once a row is uploaded. VarBOSett lists columns locked once
     ''' SettFlag is 1.
@@ -65,7 +65,7 @@ Public Class UcRDFWDRollover
 #Region "UI PAGE UPDATE"
     Private Sub ApplyUIText()
 
-        Dim language As RiskkMultilingual.Class_EN_US = MainMdl.MYLanguage
+        Dim language As FendarenMultilingual.Class_EN_US = MainMdl.MYLanguage
 
         ' ===================================================================
         ' *******************************************************************
@@ -159,7 +159,7 @@ Public Class UcRDFWDRollover
         If dvpFWDRoll.Validate = False Then Exit Sub
 
         gcFWDRoll.DataSource = Nothing
-        DTFWDRoll = RiskkServices.RadarDerivativeService.GetCurFWDMaturityList(cmbCycle.EditValue, cmbFundCode.EditValue)
+        DTFWDRoll = FendarenServices.RadarDerivativeService.GetCurFWDMaturityList(cmbCycle.EditValue, cmbFundCode.EditValue)
         ' Columns are added only when the service table lacks them. DefaultValue applies only to
         ' new rows, so the loop below sets each existing row.
         If DTFWDRoll.Columns.Contains("Select") = False Then
@@ -214,7 +214,7 @@ Public Class UcRDFWDRollover
     Private Function UpdateFWDMaturityAmt(ByRef r_sErrMsg As String) As Boolean
         Dim blnSucess As Boolean = False
 
-        DTFWDRoll = CType(gcFWDRoll.DataSource, RiskkServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable)
+        DTFWDRoll = CType(gcFWDRoll.DataSource, FendarenServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable)
         DTFWDRoll.AcceptChanges()
         For iRow As Integer = 0 To DTFWDRoll.Rows.Count - 1
             ' A single selected, settled row stops the whole update, and nothing is sent. Row
@@ -235,7 +235,7 @@ Public Class UcRDFWDRollover
         DT = DTFWDRoll.DefaultView.ToTable
 
         If DT.Rows.Count > 0 Then
-            If RiskkServices.RadarDerivativeService.UpdFWDMaturityAmt(DT) Then
+            If FendarenServices.RadarDerivativeService.UpdFWDMaturityAmt(DT) Then
                 MessageBox.Show("Currency Forward(s) maturity's settlement amount updated!", "Update Settlement Amount", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Initialise()
             End If
@@ -253,7 +253,7 @@ Public Class UcRDFWDRollover
     Private Function SaveOrder(ByRef r_sErrMsg As String) As Boolean
         Dim blnSucess As Boolean = False
 
-        DTFWDRoll = CType(gcFWDRoll.DataSource, RiskkServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable)
+        DTFWDRoll = CType(gcFWDRoll.DataSource, FendarenServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable)
         DTFWDRoll.AcceptChanges()
         ' Every selected row must pass all four checks before anything is sent. The first failure
         ' stops the save and reports its 1-based row.
@@ -291,7 +291,7 @@ Public Class UcRDFWDRollover
 
         If DT.Rows.Count > 0 Then
             ' On success the screen is reset. On a False result no message is shown.
-            If RiskkServices.RadarDerivativeService.SaveFOFWDTrn(DT, True, True) Then
+            If FendarenServices.RadarDerivativeService.SaveFOFWDTrn(DT, True, True) Then
                 MessageBox.Show("Order Saved!", "Currency Forward Oder", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Initialise()
             End If
@@ -309,7 +309,7 @@ Public Class UcRDFWDRollover
         v_sVetoErr = ""
 
         If v_sFundCode <> "" Then
-            VetoChecking = RiskkServices.LimitEngineService.GetVetoByFundStock(v_sFundCode, v_sStockCode, v_sVetoErr, "LNK")
+            VetoChecking = FendarenServices.LimitEngineService.GetVetoByFundStock(v_sFundCode, v_sStockCode, v_sVetoErr, "LNK")
             If VetoChecking = False Then
                 v_sVetoErr = VetoChecking & " - " & v_sVetoErr
             Else
@@ -383,15 +383,15 @@ Public Class UcRDFWDRollover
 
         Select Case UCase(v_ObjCmb.Name)
             Case "CMBFUNDCODE"
-                Dim dt_GEN_QUICK_TEMPLATE As RiskkServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
+                Dim dt_GEN_QUICK_TEMPLATE As FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
                 ' Single quotes are doubled because the company and user IDs go inside SQL string
                 ' literals.
-                dt_GEN_QUICK_TEMPLATE = RiskkServices.UtilityService.GetLookUpData("qFundCode|FundName", String.Format("dbo.fn_GetFundListByCompany('{0}')", Replace(CStr(g_CurrentCompanyID), "'", "''")), v_sKey, " qFundCode IN (SELECT qFundCode  FROM dbo.fn_GetFundListByUser('" & Replace(CStr(SecurityManager.CurrentUser.U_ID), "'", "''") & "') AS Fund)")
+                dt_GEN_QUICK_TEMPLATE = FendarenServices.UtilityService.GetLookUpData("qFundCode|FundName", String.Format("dbo.fn_GetFundListByCompany('{0}')", Replace(CStr(g_CurrentCompanyID), "'", "''")), v_sKey, " qFundCode IN (SELECT qFundCode  FROM dbo.fn_GetFundListByUser('" & Replace(CStr(SecurityManager.CurrentUser.U_ID), "'", "''") & "') AS Fund)")
 
                 ' The "%%" row for all funds is added only for a full list. It is not added when
                 ' the list is narrowed by typed text.
                 If v_sKey = Nothing Then
-                    Dim drGEN_QUICK_TEMPLATE As RiskkServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpRow
+                    Dim drGEN_QUICK_TEMPLATE As FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpRow
                     drGEN_QUICK_TEMPLATE = dt_GEN_QUICK_TEMPLATE.NewGeneralLookUpRow
                     drGEN_QUICK_TEMPLATE("qFundCode") = "%%"
                     drGEN_QUICK_TEMPLATE("FundName") = MainMdl.MYLanguage.Str_AllFunds
@@ -461,9 +461,9 @@ Public Class UcRDFWDRollover
             'maturity rolling
             If e.Column.FieldName = "RollTenor" Then
                 'Set Value date
-                DTFWDRoll(iRow)("MaturityDate") = RiskkServices.UtilityService.GetWorkDay(DTFWDRoll(iRow)("ExMaturityDate"), DTFWDRoll(iRow)("RollTenor"), sGlobalCountryID)
+                DTFWDRoll(iRow)("MaturityDate") = FendarenServices.UtilityService.GetWorkDay(DTFWDRoll(iRow)("ExMaturityDate"), DTFWDRoll(iRow)("RollTenor"), sGlobalCountryID)
                 'Fixing Date
-                DTFWDRoll(iRow)("FixingDate") = RiskkServices.UtilityService.GetWorkDay(DTFWDRoll(iRow)("MaturityDate"), -2, sGlobalCountryID)
+                DTFWDRoll(iRow)("FixingDate") = FendarenServices.UtilityService.GetWorkDay(DTFWDRoll(iRow)("MaturityDate"), -2, sGlobalCountryID)
                 ' MaturityDate comes from the old maturity plus the tenor in working days, and the
                 ' fixing date is two working days earlier. ValCode is then rebuilt from the new
                 ' maturity.
@@ -492,7 +492,7 @@ Public Class UcRDFWDRollover
                 DTFWDRoll(iRow)("RollTenor") = DateDiff(DateInterval.Day, DTFWDRoll(iRow)("ExMaturityDate"), DTFWDRoll(iRow)("MaturityDate"))
 
                 'Fixing Date
-                DTFWDRoll(iRow)("FixingDate") = RiskkServices.UtilityService.GetWorkDay(DTFWDRoll(iRow)("MaturityDate"), -2, sGlobalCountryID)
+                DTFWDRoll(iRow)("FixingDate") = FendarenServices.UtilityService.GetWorkDay(DTFWDRoll(iRow)("MaturityDate"), -2, sGlobalCountryID)
 
                 ' RollTenor is set as calendar days between old and new maturity. The fixing date
                 ' is two working days before maturity.

@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
-Imports RiskkControls
+Imports FendarenControls
 
 Partial Public Class UcRDLNKOrder
     Inherits DevExpress.XtraEditors.XtraUserControl
@@ -35,7 +35,7 @@ Partial Public Class UcRDLNKOrder
                     ' CInt throws if txtTenor is empty. The price from the dialog is divided by
                     ' 100 with floating division, so 250 is sent as 2.5. The same price and header
                     ' fields go with every fund row.
-                    If RiskkServiceRef.RiskkServices.RadarDerivativeService.SaveLNKFoTrn(o.GetRowCellValue(i, gccLnkTrnID), txtLnkOrderID.Text, o.GetRowCellValue(i, gccFundCode), cmbBaseCurr.Text, txtAltCurrency.Text, txtStockCode.Text, dtpTradeDate.DateTime, dtDefaultDate, dtDefaultDate, dtDefaultDate, dtDefaultDate, CInt(txtTenor.Text), o.GetRowCellValue(i, gccOrderAmount), o.GetRowCellValue(i, gccOrderYield), calcWSYield.Value, calcSpotPrice.Value, calcStrikePrice.Value, 0, o.GetRowCellValue(i, gccWSProfit), 0, o.GetRowCellValue(i, gccRepresentative), cmbCP.Text, mmRemakrs.Text, cTransCode, iLastDonePrice / 100, "DF", o.GetRowCellValue(i, gccInstructionID), txtTreasuryDealer.Text, cmbCurrencyPair.EditValue, cmbSettCurr.EditValue, calcPriceMultiple.Value, cmbUnderlyingAsset.EditValue, 0, "", sDerType, sTrnCode, calcLNPrice.Value, 0, 0, 0, False, 0, 0, "") = True Then
+                    If FendarenServiceRef.FendarenServices.RadarDerivativeService.SaveLNKFoTrn(o.GetRowCellValue(i, gccLnkTrnID), txtLnkOrderID.Text, o.GetRowCellValue(i, gccFundCode), cmbBaseCurr.Text, txtAltCurrency.Text, txtStockCode.Text, dtpTradeDate.DateTime, dtDefaultDate, dtDefaultDate, dtDefaultDate, dtDefaultDate, CInt(txtTenor.Text), o.GetRowCellValue(i, gccOrderAmount), o.GetRowCellValue(i, gccOrderYield), calcWSYield.Value, calcSpotPrice.Value, calcStrikePrice.Value, 0, o.GetRowCellValue(i, gccWSProfit), 0, o.GetRowCellValue(i, gccRepresentative), cmbCP.Text, mmRemakrs.Text, cTransCode, iLastDonePrice / 100, "DF", o.GetRowCellValue(i, gccInstructionID), txtTreasuryDealer.Text, cmbCurrencyPair.EditValue, cmbSettCurr.EditValue, calcPriceMultiple.Value, cmbUnderlyingAsset.EditValue, 0, "", sDerType, sTrnCode, calcLNPrice.Value, 0, 0, 0, False, 0, 0, "") = True Then
                         ' An e-mail goes out only for rows with a representative. The upload
                         ' status is still written for the others.
                         If o.GetRowCellValue(i, gccRepresentative) <> "" Then

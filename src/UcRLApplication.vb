@@ -61,10 +61,10 @@ Public Class UcRLApplication
     Private Sub FillGrid()
         Try
 
-            Dim dtSdfGeneral As New RiskkServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
+            Dim dtSdfGeneral As New FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
             ' These field names must match the columns added on load and the key read when
             ' editing.
-            dtSdfGeneral = RiskkServiceRef.RiskkServices.UtilityService.GetLookUpData("qLoanAccCode|qBorrowerCode", "BoLonApplicationSdf", Nothing, Nothing, Nothing, Nothing)
+            dtSdfGeneral = FendarenServiceRef.FendarenServices.UtilityService.GetLookUpData("qLoanAccCode|qBorrowerCode", "BoLonApplicationSdf", Nothing, Nothing, Nothing, Nothing)
 
             Dim CurRecIdx As Integer
             ' Focus is restored by row position, not by key, so after rows are added or removed it

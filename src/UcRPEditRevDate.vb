@@ -1,4 +1,4 @@
-Imports FendarenServiceRef.Riskkservices
+Imports FendarenServiceRef.FendarenServices
 Imports FendarenServiceRef.RS_RadarPortFolio.DsProGenBo
 Imports DevExpress.Data
 Imports DevExpress.XtraEditors.Controls
@@ -356,7 +356,7 @@ Public Class UcRPEditRevDate
                         If CBool(GridView1.GetRowCellValue(ilp, "Selection")) Then
                             ' Each row is a separate service call. If one throws, the rows before
                             ' it stay updated, the rest are skipped, and Init is not reached.
-                            Call FendarenServiceRef.Riskkservices.RadarPortFolioService.UpdateTranReverse(GridView1.GetRowCellValue(ilp, "qEventTrxID").ToString, CDate(dtpReversalDate.Text))
+                            Call FendarenServiceRef.FendarenServices.RadarPortFolioService.UpdateTranReverse(GridView1.GetRowCellValue(ilp, "qEventTrxID").ToString, CDate(dtpReversalDate.Text))
                         End If
                     Next ilp
                     ' The number shown is the footer count, not the number of calls made.
@@ -364,7 +364,7 @@ Public Class UcRPEditRevDate
                 Else    'Settlement
                     For ilp As Integer = 0 To (GridView2.RowCount() - 1)
                         If CBool(GridView2.GetRowCellValue(ilp, "Selection")) Then
-                            Call FendarenServiceRef.Riskkservices.RadarPortFolioService.UpdateSettReverse(GridView2.GetRowCellValue(ilp, "qSettleID").ToString, CDate(dtpReversalDate.Text))
+                            Call FendarenServiceRef.FendarenServices.RadarPortFolioService.UpdateSettReverse(GridView2.GetRowCellValue(ilp, "qSettleID").ToString, CDate(dtpReversalDate.Text))
                         End If
                     Next ilp
                     MessageBox.Show(iTotalChecked & MYLanguage.Str_RevDate, MYLanguage.Str_RevDateResult, MessageBoxButtons.OK)

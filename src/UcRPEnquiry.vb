@@ -1,4 +1,4 @@
-Imports RiskkServiceRef
+Imports FendarenServiceRef
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 Imports System.Threading

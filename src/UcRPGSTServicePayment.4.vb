@@ -67,7 +67,7 @@ Partial Public Class UcRPGSTServicePayment
             End If
 
         Catch ex As Exception
-            If FendarenCommonLib.ShareWin.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -110,7 +110,7 @@ Partial Public Class UcRPGSTServicePayment
 
 
         Catch ex As Exception
-            If FendarenCommonLib.ShareWin.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -157,7 +157,7 @@ Partial Public Class UcRPGSTServicePayment
             End If
 
         Catch ex As Exception
-            If FendarenCommonLib.ShareWin.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -175,7 +175,7 @@ Partial Public Class UcRPGSTServicePayment
             End If
             ValidateMainControl = False
         Catch ex As Exception
-            If FendarenCommonLib.ShareWin.ExceptionPolicy.HandleException(ex, "PresentaionPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentaionPolicy") Then
                 Throw
             End If
         End Try
@@ -263,7 +263,7 @@ Partial Public Class UcRPGSTServicePayment
                 End If
             End If
         Catch ex As Exception
-            If FendarenCommonLib.ShareWin.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -439,7 +439,7 @@ Partial Public Class UcRPGSTServicePayment
                 Next
             End If
         Catch ex As Exception
-            If FendarenCommonLib.ShareWin.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try

@@ -2,7 +2,7 @@ Imports Microsoft.VisualBasic
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors
 Imports DevExpress.Utils
-Imports RiskkServiceRef
+Imports FendarenServiceRef
 
 Partial Public Class UcRSAllocation
     Inherits DevExpress.XtraEditors.XtraUserControl
@@ -15,7 +15,7 @@ Partial Public Class UcRSAllocation
     Friend WithEvents GvColFXCurrency As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GvColFXRate As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GvColFXNetProceed As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents CmbBroker As RiskkControls.RiskkLookUpEdit
+    Friend WithEvents CmbBroker As FendarenControls.FendarenLookUpEdit
     Friend WithEvents GvColQuantity As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents GvColNetProceedFC As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents LblSecurityName As DevExpress.XtraEditors.LabelControl
@@ -119,7 +119,7 @@ Partial Public Class UcRSAllocation
     ''' <summary>
     ''' The back office business date is read once, when the control is created.
     ''' </summary>
-    Private dtBoBizDate As Date = RiskkServices.UtilityService.GetBoBizDate(0, 0) 'To reset value when refresh and delete / added new item to grid -  20231127
+    Private dtBoBizDate As Date = FendarenServices.UtilityService.GetBoBizDate(0, 0) 'To reset value when refresh and delete / added new item to grid -  20231127
     Private DT As New DataTable 'To store Original Order into DT -  20231127
     Private dOriginalTotalUnit As Double = 0 'To store original TotalUnitDone
     Private DTBreachAprTrn As New RS_LimitEngine.DsProRskMo._FoAAABreachAprTrnDataTable
@@ -193,7 +193,7 @@ Partial Public Class UcRSAllocation
             ' Choosing a stock resets the trade date to that date and reloads its orders.
             If CmbStock.EditValue <> Nothing Then
                 Dim dtStockMaster As DataTable
-                dtStockMaster = RiskkServices.RadarStockService.GetStockDetails(CmbStock.EditValue.ToString, "BUY")
+                dtStockMaster = FendarenServices.RadarStockService.GetStockDetails(CmbStock.EditValue.ToString, "BUY")
 
                 LblSecurityName.Text = dtStockMaster(0)("StockName")
                 TxtCurrency.Text = dtStockMaster(0)("Currency")

@@ -33,7 +33,7 @@ Partial Class UcRSOrderAmendment
         Me.CmbStock = New DevExpress.XtraEditors.LookUpEdit()
         Me.LblSecCode = New DevExpress.XtraEditors.LabelControl()
         Me.LblPrice = New DevExpress.XtraEditors.LabelControl()
-        Me.CmbBroker = New RiskkControls.RiskkLookUpEdit()
+        Me.CmbBroker = New FendarenControls.FendarenLookUpEdit()
         Me.TxtCPName = New DevExpress.XtraEditors.TextEdit()
         Me.LblCP = New DevExpress.XtraEditors.LabelControl()
         Me.PnFooter = New DevExpress.XtraEditors.PanelControl()

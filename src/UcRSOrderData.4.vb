@@ -15,8 +15,8 @@ Imports DevExpress.XtraTreeList
 Imports System.Data.SqlClient
 Imports DevExpress.XtraGrid.Views.BandedGrid
 Imports DevExpress.XtraReports.UI
-Imports RiskkCommonLib
-Imports RiskkServiceRef
+Imports FendarenCommonLib
+Imports FendarenServiceRef
 Imports DevExpress.XtraTreeList.Nodes
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid
@@ -38,7 +38,7 @@ Partial Public Class UcRSOrderData
             Dim dsTranCheck As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
             ' The checks use the stored row, not the grid's copy. If the row is gone, the user is
             ' asked to refresh.
-            dsTranCheck = RiskkServices.RadarStockService.GetFoEqtOrderDataByOrderID(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qOrderID"))
+            dsTranCheck = FendarenServices.RadarStockService.GetFoEqtOrderDataByOrderID(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qOrderID"))
 
             'check data not found
             If dsTranCheck.Rows.Count = 0 Then
@@ -57,7 +57,7 @@ Partial Public Class UcRSOrderData
                     If GridView.FocusedColumn.FieldName = "OrderPrice" Then
                         Dim ValueAllow As Boolean = True
 
-                        If RiskkServices.UtilityService.GetCompanySetting("RSWarningSellAtLoss") = True Then
+                        If FendarenServices.UtilityService.GetCompanySetting("RSWarningSellAtLoss") = True Then
                             ' Check Sell at loss 
                             If GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qTrnCode").ToString.ToUpper = "SS" Then
                                 Dim d_FundCode As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qFundCode").ToString
@@ -65,7 +65,7 @@ Partial Public Class UcRSOrderData
                                 Dim d_AvgCost As Double = 0.0
                                 ' The average cost is taken at the date from GetBoBizDate(0, -1)
                                 ' for this fund and stock.
-                                d_AvgCost = RiskkServices.RadarStockService.GetAvgCostSCByDateFundStock(RiskkServices.UtilityService.GetBoBizDate(0, -1), d_FundCode, d_StockCode)
+                                d_AvgCost = FendarenServices.RadarStockService.GetAvgCostSCByDateFundStock(FendarenServices.UtilityService.GetBoBizDate(0, -1), d_FundCode, d_StockCode)
 
                                 ' Only SS rows are checked for selling below average cost, and
                                 ' only when RSWarningSellAtLoss is on. Answering No rejects the
@@ -90,7 +90,7 @@ Partial Public Class UcRSOrderData
 
                         Dim sOrderId As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qOrderID")
                         Dim dsTran As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
-                        dsTran = RiskkServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
+                        dsTran = FendarenServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
 
                         If dsTran.Rows.Count > 0 Then
                             Dim DealEqtAvailLimit As Double = 0.0
@@ -132,9 +132,9 @@ Partial Public Class UcRSOrderData
                                 ' selects the order-level limit, and the allocation branches pass
                                 ' "A" instead. bLimitCredit and bMaxLimit come back through the
                                 ' argument list.
-                                iTradeLimit = RiskkServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
+                                iTradeLimit = FendarenServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
                                                               IIf(dsTran(0).qTrnCode = "SP", "B", "S"), "O", _
-                                                              RiskkServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
+                                                              FendarenServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
 
                                 ' The existing comment marks this case. For a sell with no credit,
                                 ' the trade limit is replaced by a fixed large value, so the
@@ -162,10 +162,10 @@ Partial Public Class UcRSOrderData
                                     ' warns and the value is allowed. When it is off, the error is
                                     ' shown and ValueAllowByPriceLimit stays False, so the edit is
                                     ' rejected without saving.
-                                    blnWarningPriceLimit = CBool(RiskkServices.UtilityService.GetCompanySetting("RSWarningPriceLimit"))
+                                    blnWarningPriceLimit = CBool(FendarenServices.UtilityService.GetCompanySetting("RSWarningPriceLimit"))
 
                                     If dsTran(0).qTrnCode = "SP" Then
-                                        dblMargin = RiskkServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "B")
+                                        dblMargin = FendarenServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "B")
                                         ' A margin of -1 means no price limit applies to the
                                         ' stock. Buys (SP) are checked against the upside limit
                                         ' and sells against the downside limit.
@@ -181,7 +181,7 @@ Partial Public Class UcRSOrderData
                                             ValueAllowByPriceLimit = True
                                         End If
                                     Else
-                                        dblMargin = RiskkServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "S")
+                                        dblMargin = FendarenServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "S")
                                         If dblMargin <> -1 And CDbl(e.Value) < dblMargin Then
                                             If blnWarningPriceLimit Then
                                                 XtraMessageBox.Show("Warning! Price entered below Downside Limit: " & dblMargin.ToString, "Downside Limit", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -205,7 +205,7 @@ Partial Public Class UcRSOrderData
                                         dsTran(0).OrderCost = dsTran(0).OrderMV
 
                                         dsTran(0).KeyInBy = SecurityManager.CurrentUser.U_ID
-                                        dsTran(0).KeyInDate = RiskkServices.UtilityService.g_dtSysNow()
+                                        dsTran(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
 
                                         ' The daily threshold is only evaluated when both quantity
                                         ' and price are positive.
@@ -221,15 +221,15 @@ Partial Public Class UcRSOrderData
                                             ' on and the alert level is "ORDER". The allocation
                                             ' branches require "ALLOCATION", so only one stage
                                             ' ever raises the alert.
-                                            If CBool(RiskkServices.UtilityService.GetCompanySetting("DailyThresHold")) And (RiskkServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ORDER" Then
+                                            If CBool(FendarenServices.UtilityService.GetCompanySetting("DailyThresHold")) And (FendarenServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ORDER" Then
                                                 Dim dt As New RS_SDFCompliance.dsSDFCompliance.aaAAAThresholdTierSdfDataTable
                                                 ' If no tier is returned, the check is skipped and
                                                 ' the labels are not updated.
-                                                dt = RiskkServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
+                                                dt = FendarenServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
 
                                                 If dt.Rows.Count > 0 Then
-                                                    d_CPL = RiskkServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (IIf(dsTran(0).qTrnCode = "SP", ((dsTran(0).OrderCost / d_ExchgRateSF) * -1), (dsTran(0).OrderCost / d_ExchgRateSF)))) - IIf(dsTran(0).qTrnCode = "SP", ((d_Qty / d_ExchgRateSF) * -1), (d_Qty / d_ExchgRateSF)))
-                                                    d_NPT = RiskkServices.RadarStockService.GetCurrentThresholdTierAmt
+                                                    d_CPL = FendarenServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (IIf(dsTran(0).qTrnCode = "SP", ((dsTran(0).OrderCost / d_ExchgRateSF) * -1), (dsTran(0).OrderCost / d_ExchgRateSF)))) - IIf(dsTran(0).qTrnCode = "SP", ((d_Qty / d_ExchgRateSF) * -1), (d_Qty / d_ExchgRateSF)))
+                                                    d_NPT = FendarenServices.RadarStockService.GetCurrentThresholdTierAmt
                                                     LblCPLAmt.Text = "RM " & FormatNumber(d_CPL, 2)
                                                     LblNPTAmt.Text = "RM " & FormatNumber(d_NPT, 2)
                                                     ' Answering Yes lets the save go ahead and sets bl,
@@ -258,7 +258,7 @@ Partial Public Class UcRSOrderData
                                         ' The save comes before SendEmailAlert, so an alert is
                                         ' only sent once the update call has returned. RefreshGrid
                                         ' and RefreshDailyThreshold then show the stored values.
-                                        RiskkServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
+                                        FendarenServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
 
                                         If bl = True Then
                                             SendEmailAlert()
@@ -284,7 +284,7 @@ Partial Public Class UcRSOrderData
                     ElseIf GridView.FocusedColumn.FieldName = "OrderQty" Then
                         Dim sOrderId As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qOrderID")
                         Dim dsTran As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
-                        dsTran = RiskkServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
+                        dsTran = FendarenServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
 
                         If dsTran.Rows.Count > 0 Then
 
@@ -321,9 +321,9 @@ Partial Public Class UcRSOrderData
                                 Dim iTradeLimit As Double = 0.0
                                 Dim bLimitCredit As Boolean = False
                                 Dim bMaxLimit As Double = 0.0
-                                iTradeLimit = RiskkServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
+                                iTradeLimit = FendarenServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
                                                               IIf(dsTran(0).qTrnCode = "SP", "B", "S"), "O", _
-                                                              RiskkServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
+                                                              FendarenServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
 
                                 If bLimitCredit = False And dsTran(0).qTrnCode = "SS" Then
 
@@ -355,7 +355,7 @@ Partial Public Class UcRSOrderData
                                     dsTran(0).OrderCost = dsTran(0).OrderMV
 
                                     dsTran(0).KeyInBy = SecurityManager.CurrentUser.U_ID
-                                    dsTran(0).KeyInDate = RiskkServices.UtilityService.g_dtSysNow()
+                                    dsTran(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
 
                                     If dsTran(0).OrderQty > 0 And e.Value > 0 Then
 
@@ -365,13 +365,13 @@ Partial Public Class UcRSOrderData
                                         Dim d_CPL As Double = 0.0
                                         Dim d_NPT As Double = 0.0
 
-                                        If CBool(RiskkServices.UtilityService.GetCompanySetting("DailyThresHold")) And (RiskkServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ORDER" Then
+                                        If CBool(FendarenServices.UtilityService.GetCompanySetting("DailyThresHold")) And (FendarenServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ORDER" Then
                                             Dim dt As New RS_SDFCompliance.dsSDFCompliance.aaAAAThresholdTierSdfDataTable
-                                            dt = RiskkServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
+                                            dt = FendarenServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
 
                                             If dt.Rows.Count > 0 Then
-                                                d_CPL = RiskkServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (IIf(dsTran(0).qTrnCode = "SP", ((dsTran(0).OrderCost / d_ExchgRateSF) * -1), (dsTran(0).OrderCost / d_ExchgRateSF)))) - IIf(dsTran(0).qTrnCode = "SP", ((d_Qty / d_ExchgRateSF) * -1), (d_Qty / d_ExchgRateSF)))
-                                                d_NPT = RiskkServices.RadarStockService.GetCurrentThresholdTierAmt
+                                                d_CPL = FendarenServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (IIf(dsTran(0).qTrnCode = "SP", ((dsTran(0).OrderCost / d_ExchgRateSF) * -1), (dsTran(0).OrderCost / d_ExchgRateSF)))) - IIf(dsTran(0).qTrnCode = "SP", ((d_Qty / d_ExchgRateSF) * -1), (d_Qty / d_ExchgRateSF)))
+                                                d_NPT = FendarenServices.RadarStockService.GetCurrentThresholdTierAmt
                                                 LblCPLAmt.Text = "RM " & FormatNumber(d_CPL, 2)
                                                 LblNPTAmt.Text = "RM " & FormatNumber(d_NPT, 2)
                                                 If d_CPL > d_NPT Then
@@ -392,7 +392,7 @@ Partial Public Class UcRSOrderData
                                         End If
                                     End If
 
-                                    RiskkServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
+                                    FendarenServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
 
                                     If bl = True Then
                                         SendEmailAlert()
@@ -419,13 +419,13 @@ Partial Public Class UcRSOrderData
                         '-calc limit 
                         Dim ValueAllow As Boolean = True
 
-                        If RiskkServices.UtilityService.GetCompanySetting("RSWarningSellAtLoss") = True Then
+                        If FendarenServices.UtilityService.GetCompanySetting("RSWarningSellAtLoss") = True Then
                             ' Check Sell at loss 
                             If GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qTrnCode").ToString.ToUpper = "SS" Then
                                 Dim d_FundCode As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qFundCode").ToString
                                 Dim d_StockCode As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qStockCode").ToString
                                 Dim d_AvgCost As Double = 0.0
-                                d_AvgCost = RiskkServices.RadarStockService.GetAvgCostSCByDateFundStock(RiskkServices.UtilityService.GetBoBizDate(0, -1), d_FundCode, d_StockCode)
+                                d_AvgCost = FendarenServices.RadarStockService.GetAvgCostSCByDateFundStock(FendarenServices.UtilityService.GetBoBizDate(0, -1), d_FundCode, d_StockCode)
 
                                 If CDbl(e.Value) < d_AvgCost Then
                                     Dim v_Copy As DialogResult = XtraMessageBox.Show("Selling price are lower then average cost price!" & vbNewLine & "Do you want to continue?", _
@@ -446,7 +446,7 @@ Partial Public Class UcRSOrderData
 
                         Dim sOrderId As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qOrderID")
                         Dim dsTran As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
-                        dsTran = RiskkServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
+                        dsTran = FendarenServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
 
                         If dsTran.Rows.Count > 0 Then
                             Dim bl As Boolean = False
@@ -454,9 +454,9 @@ Partial Public Class UcRSOrderData
                             Dim iTradeLimit As Double = 0.0
                             Dim bLimitCredit As Boolean = False
                             Dim bMaxLimit As Double = 0.0
-                            iTradeLimit = RiskkServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
+                            iTradeLimit = FendarenServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
                                                       IIf(dsTran(0).qTrnCode = "SP", "B", "S"), "A", _
-                                                      RiskkServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
+                                                      FendarenServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
 
                             ' Same no-credit rule as the order branch, but the limit is taken at
                             ' allocation level "A".
@@ -474,12 +474,12 @@ Partial Public Class UcRSOrderData
                             If iTradeLimit >= Math.Round(Math.Round(e.Value, 12, MidpointRounding.AwayFromZero) * dsTran(0).AlloQty / dsTran(0).ExchgRateSF, 2, MidpointRounding.AwayFromZero) Then
 
                                 Dim blnWarningPriceLimit As Boolean = False
-                                blnWarningPriceLimit = CBool(RiskkServices.UtilityService.GetCompanySetting("RSWarningPriceLimit"))
+                                blnWarningPriceLimit = CBool(FendarenServices.UtilityService.GetCompanySetting("RSWarningPriceLimit"))
                                 Dim ValueAllowByPriceLimit As Boolean = False
                                 Dim dblMargin As Double = 0.0
 
                                 If dsTran(0).qTrnCode = "SP" Then
-                                    dblMargin = RiskkServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "B")
+                                    dblMargin = FendarenServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "B")
                                     If dblMargin <> -1 And CDbl(e.Value) > dblMargin Then
                                         If blnWarningPriceLimit Then
                                             XtraMessageBox.Show("Warning! Price entered over Upside Limit: " & dblMargin.ToString, "Upside Limit", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -492,7 +492,7 @@ Partial Public Class UcRSOrderData
                                         ValueAllowByPriceLimit = True
                                     End If
                                 Else
-                                    dblMargin = RiskkServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "S")
+                                    dblMargin = FendarenServices.LimitEngineService.GetPriceLimitByStock_TranType(dsTran(0).qStockCode, "S")
                                     If dblMargin <> -1 And CDbl(e.Value) < dblMargin Then
                                         If blnWarningPriceLimit Then
                                             XtraMessageBox.Show("Warning! Price entered below Downside Limit: " & dblMargin.ToString, "Downside Limit", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -516,29 +516,29 @@ Partial Public Class UcRSOrderData
                                     ' The allocation market value is rounded to 2 places, then
                                     ' passed through CurrencyRound for the settlement currency.
                                     ' AlloCost is set equal to it.
-                                    dsTran(0).AlloMv = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
+                                    dsTran(0).AlloMv = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
                                     dsTran(0).AlloCost = dsTran(0).AlloMv
 
                                     ' Every fee is computed on the unrounded AlloQty × AlloPrice,
                                     ' and the gross is passed twice. WSProfit is added on top of
                                     ' the computed brokerage, and OtherFee is always reset to
                                     ' zero.
-                                    dsTran(0).BrokerageFee = RiskkServices.RadarStockService.GetCalBrokerageFee("SEPARATE", dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode, dsTran(0).MarriedDeal, dsTran(0).MarriedBroRate, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty, dsTran(0).SettCurrency) + dsTran(0).WSProfit
-                                    dsTran(0).ClearingFee = RiskkServices.RadarStockService.GetCalClearingFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                    dsTran(0).BrokerageFee = FendarenServices.RadarStockService.GetCalBrokerageFee("SEPARATE", dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode, dsTran(0).MarriedDeal, dsTran(0).MarriedBroRate, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty, dsTran(0).SettCurrency) + dsTran(0).WSProfit
+                                    dsTran(0).ClearingFee = FendarenServices.RadarStockService.GetCalClearingFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
                                     dsTran(0).OtherFee = 0
-                                    dsTran(0).StampDuty = RiskkServices.RadarStockService.GetCalStampDutyFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).ExchgRateSF, dsTran(0).SettCurrency)
-                                    dsTran(0).VATF = RiskkServices.RadarStockService.GetCalVATF("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
-                                    dsTran(0).SalesTax = RiskkServices.RadarStockService.GetCalSalesTax("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
-                                    dsTran(0).TransactionLevy = RiskkServices.RadarStockService.GetCalTransactionLevy(strTrnCode, "SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                    dsTran(0).StampDuty = FendarenServices.RadarStockService.GetCalStampDutyFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).ExchgRateSF, dsTran(0).SettCurrency)
+                                    dsTran(0).VATF = FendarenServices.RadarStockService.GetCalVATF("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                    dsTran(0).SalesTax = FendarenServices.RadarStockService.GetCalSalesTax("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                    dsTran(0).TransactionLevy = FendarenServices.RadarStockService.GetCalTransactionLevy(strTrnCode, "SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
 
                                     ' Calculate GST 
-                                    Dim sCtry As String = RiskkServices.UtilityService.GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", dsTran(0).qCPCode, "")
+                                    Dim sCtry As String = FendarenServices.UtilityService.GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", dsTran(0).qCPCode, "")
                                     ' The GST rate is looked up by the counterparty's country, the
                                     ' trade date, the fund, the stock and the counterparty. VAT
                                     ' applies to brokerage only. Example: brokerage 100.00 at rate
                                     ' 0.06 gives 6.00.
-                                    Dim GSTRate As Decimal = RiskkServices.UtilityService.GetTaxRateByTaxCodeNDate("BROFEEEQ", dsTran(0).TradeDate, sCtry, dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode)
-                                    dsTran(0).VAT = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).BrokerageFee * GSTRate, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
+                                    Dim GSTRate As Decimal = FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("BROFEEEQ", dsTran(0).TradeDate, sCtry, dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode)
+                                    dsTran(0).VAT = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).BrokerageFee * GSTRate, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
                                     dsTran(0).GSTRevCharge = 0
 
                                     ' For a purchase, net proceeds are gross plus all charges and
@@ -547,16 +547,16 @@ Partial Public Class UcRSOrderData
                                     ' 50: a sale gives 9,950 and a purchase gives −10,050.
                                     If dsTran(0).qTrnCode = "SP" Then
                                         dsTran(0).GrossProceed = CDec((dsTran(0).AlloMv * -1))
-                                        dsTran(0).NetProceed = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice + dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency) * -1
+                                        dsTran(0).NetProceed = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice + dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency) * -1
                                     Else
 
                                         dsTran(0).GrossProceed = (dsTran(0).AlloMv)
-                                        dsTran(0).NetProceed = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice - (dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy), 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
+                                        dsTran(0).NetProceed = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice - (dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy), 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
 
                                     End If
 
                                     dsTran(0).KeyInBy = SecurityManager.CurrentUser.U_ID
-                                    dsTran(0).KeyInDate = RiskkServices.UtilityService.g_dtSysNow()
+                                    dsTran(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
 
                                     If dsTran(0).AlloQty > 0 And e.Value > 0 Then
 
@@ -566,15 +566,15 @@ Partial Public Class UcRSOrderData
                                         Dim d_CPL As Double = 0.0
                                         Dim d_NPT As Double = 0.0
 
-                                        If CBool(RiskkServices.UtilityService.GetCompanySetting("DailyThresHold")) And (RiskkServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ALLOCATION" Then
+                                        If CBool(FendarenServices.UtilityService.GetCompanySetting("DailyThresHold")) And (FendarenServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ALLOCATION" Then
                                             Dim dt As New RS_SDFCompliance.dsSDFCompliance.aaAAAThresholdTierSdfDataTable
-                                            dt = RiskkServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
+                                            dt = FendarenServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
                                             If dt.Rows.Count > 0 Then
-                                                d_CPL = RiskkServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (dsTran(0).NetProceed / d_ExchgRateSF)) - (d_Qty / d_ExchgRateSF))
+                                                d_CPL = FendarenServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (dsTran(0).NetProceed / d_ExchgRateSF)) - (d_Qty / d_ExchgRateSF))
                                                 ' NetProceed, not market value, drives the
                                                 ' allocation-stage threshold, so fees and taxes
                                                 ' count toward the purchase level.
-                                                d_NPT = RiskkServices.RadarStockService.GetCurrentThresholdTierAmt
+                                                d_NPT = FendarenServices.RadarStockService.GetCurrentThresholdTierAmt
                                                 ' The percentage of the tier amount is rounded to 4
                                                 ' places. It is shown as 0 when the tier amount is
                                                 ' zero, which avoids dividing by zero.
@@ -600,7 +600,7 @@ Partial Public Class UcRSOrderData
 
                                     ' This call with qStkTrnID happens on every accepted
                                     ' allocation-price change, and before the save.
-                                    RiskkServices.SDFComplianceService.FoAAAAApprovalTrnReverseByEventTrxID(dsTran(0).qStkTrnID)
+                                    FendarenServices.SDFComplianceService.FoAAAAApprovalTrnReverseByEventTrxID(dsTran(0).qStkTrnID)
 
                                     ' Allocation changes move the matching flag: M, M1, C1, C2 and
                                     ' D become PA; RN becomes RM; RA becomes RB. Any other value
@@ -613,7 +613,7 @@ Partial Public Class UcRSOrderData
                                         dsTran(0).OmgeoFlag = "RB"
                                     End If
 
-                                    RiskkServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
+                                    FendarenServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
 
                                     If bl = True Then
                                         SendEmailAlert()
@@ -654,7 +654,7 @@ Partial Public Class UcRSOrderData
 
                                 Dim sOrderId As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qOrderID")
                                 Dim dsTran As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
-                                dsTran = RiskkServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
+                                dsTran = FendarenServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
 
                                 If dsTran.Rows.Count > 0 Then
                                     Dim bl As Boolean = False
@@ -662,9 +662,9 @@ Partial Public Class UcRSOrderData
                                     Dim iTradeLimit As Double = 0.0
                                     Dim bLimitCredit As Boolean = False
                                     Dim bMaxLimit As Double = 0.0
-                                    iTradeLimit = RiskkServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
+                                    iTradeLimit = FendarenServices.LimitEngineService.GetLimit(bLimitCredit, dsTran(0).qFundCode, dsTran(0).qStockCode, _
                                                               IIf(dsTran(0).qTrnCode = "SP", "B", "S"), "A", _
-                                                              RiskkServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
+                                                              FendarenServices.RadarStockService.GetSettlementLength(dsTran(0).qStockCode), 1, bMaxLimit)
 
                                     If bLimitCredit = False And dsTran(0).qTrnCode = "SS" Then
 
@@ -691,35 +691,35 @@ Partial Public Class UcRSOrderData
                                         Dim strTrnCode As String = IIf(dsTran(0).qTrnCode = "SP", "B", "S")
 
                                         dsTran(0).AlloQty = Math.Round(e.Value, 2, MidpointRounding.AwayFromZero)
-                                        dsTran(0).AlloMv = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
+                                        dsTran(0).AlloMv = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
                                         dsTran(0).AlloCost = dsTran(0).AlloMv
 
-                                        dsTran(0).BrokerageFee = RiskkServices.RadarStockService.GetCalBrokerageFee("SEPARATE", dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode, dsTran(0).MarriedDeal, dsTran(0).MarriedBroRate, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty, dsTran(0).SettCurrency) + dsTran(0).WSProfit
-                                        dsTran(0).ClearingFee = RiskkServices.RadarStockService.GetCalClearingFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                        dsTran(0).BrokerageFee = FendarenServices.RadarStockService.GetCalBrokerageFee("SEPARATE", dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode, dsTran(0).MarriedDeal, dsTran(0).MarriedBroRate, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty, dsTran(0).SettCurrency) + dsTran(0).WSProfit
+                                        dsTran(0).ClearingFee = FendarenServices.RadarStockService.GetCalClearingFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
                                         dsTran(0).OtherFee = 0
-                                        dsTran(0).StampDuty = RiskkServices.RadarStockService.GetCalStampDutyFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).ExchgRateSF, dsTran(0).SettCurrency)
-                                        dsTran(0).VATF = RiskkServices.RadarStockService.GetCalVATF("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
-                                        dsTran(0).SalesTax = RiskkServices.RadarStockService.GetCalSalesTax("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
-                                        dsTran(0).TransactionLevy = RiskkServices.RadarStockService.GetCalTransactionLevy(strTrnCode, "SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                        dsTran(0).StampDuty = FendarenServices.RadarStockService.GetCalStampDutyFee("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).ExchgRateSF, dsTran(0).SettCurrency)
+                                        dsTran(0).VATF = FendarenServices.RadarStockService.GetCalVATF("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                        dsTran(0).SalesTax = FendarenServices.RadarStockService.GetCalSalesTax("SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
+                                        dsTran(0).TransactionLevy = FendarenServices.RadarStockService.GetCalTransactionLevy(strTrnCode, "SEPARATE", dsTran(0).qCPCode, dsTran(0).qStockCode, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).AlloQty * dsTran(0).AlloPrice, dsTran(0).SettCurrency)
 
                                         ' Calculate GST 
-                                        Dim sCtry As String = RiskkServices.UtilityService.GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", dsTran(0).qCPCode, "")
-                                        Dim GSTRate As Decimal = RiskkServices.UtilityService.GetTaxRateByTaxCodeNDate("BROFEEEQ", dsTran(0).TradeDate, sCtry, dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode)
-                                        dsTran(0).VAT = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).BrokerageFee * GSTRate, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
+                                        Dim sCtry As String = FendarenServices.UtilityService.GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", dsTran(0).qCPCode, "")
+                                        Dim GSTRate As Decimal = FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("BROFEEEQ", dsTran(0).TradeDate, sCtry, dsTran(0).qFundCode, dsTran(0).qStockCode, dsTran(0).qCPCode)
+                                        dsTran(0).VAT = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).BrokerageFee * GSTRate, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
                                         dsTran(0).GSTRevCharge = 0
 
                                         If dsTran(0).qTrnCode = "SP" Then
                                             dsTran(0).GrossProceed = CDec((dsTran(0).AlloMv * -1))
-                                            dsTran(0).NetProceed = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice + dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency) * -1
+                                            dsTran(0).NetProceed = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice + dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy, 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency) * -1
                                         Else
 
                                             dsTran(0).GrossProceed = (dsTran(0).AlloMv)
-                                            dsTran(0).NetProceed = RiskkServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice - (dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy), 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
+                                            dsTran(0).NetProceed = FendarenServices.UtilityService.CurrencyRound(Math.Round(dsTran(0).AlloQty * dsTran(0).AlloPrice - (dsTran(0).BrokerageFee + dsTran(0).ClearingFee + dsTran(0).StampDuty + dsTran(0).OtherFee + dsTran(0).VAT + dsTran(0).VATF + dsTran(0).SalesTax + dsTran(0).TransactionLevy), 2, MidpointRounding.AwayFromZero), dsTran(0).SettCurrency)
 
                                         End If
 
                                         dsTran(0).KeyInBy = SecurityManager.CurrentUser.U_ID
-                                        dsTran(0).KeyInDate = RiskkServices.UtilityService.g_dtSysNow()
+                                        dsTran(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
 
                                         ' A non-zero allocation keeps Uploaded as "F" and a zero
                                         ' allocation sets "A". Neither is "T", so the row stays
@@ -736,12 +736,12 @@ Partial Public Class UcRSOrderData
                                         Dim d_CPL As Double = 0.0
                                         Dim d_NPT As Double = 0.0
 
-                                        If CBool(RiskkServices.UtilityService.GetCompanySetting("DailyThresHold")) And (RiskkServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ALLOCATION" Then
+                                        If CBool(FendarenServices.UtilityService.GetCompanySetting("DailyThresHold")) And (FendarenServices.UtilityService.GetCompanySetting("DailyThresholdAlertLevel")).ToUpper = "ALLOCATION" Then
                                             Dim dt As New RS_SDFCompliance.dsSDFCompliance.aaAAAThresholdTierSdfDataTable
-                                            dt = RiskkServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
+                                            dt = FendarenServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
                                             If dt.Rows.Count > 0 Then
-                                                d_CPL = RiskkServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (dsTran(0).NetProceed / d_ExchgRateSF)) - (d_Qty / d_ExchgRateSF))
-                                                d_NPT = RiskkServices.RadarStockService.GetCurrentThresholdTierAmt
+                                                d_CPL = FendarenServices.RadarStockService.GetCurrentPurchaseLevel(CDate(GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "TradeDate"))) - (IIf(e.Value = 0, 0, (dsTran(0).NetProceed / d_ExchgRateSF)) - (d_Qty / d_ExchgRateSF))
+                                                d_NPT = FendarenServices.RadarStockService.GetCurrentThresholdTierAmt
                                                 LblCPLAmt.Text = "RM " & FormatNumber(d_CPL, 2) & " ( " & IIf(d_NPT = 0, 0, Math.Round((d_CPL / d_NPT * 100), 4)).ToString & " % )"
                                                 LblNPTAmt.Text = "RM " & FormatNumber(d_NPT, 2)
                                                 If d_CPL > d_NPT Then
@@ -763,7 +763,7 @@ Partial Public Class UcRSOrderData
 
                                         ' Called with qStkTrnID on every accepted
                                         ' allocation-quantity change, before the save.
-                                        RiskkServices.SDFComplianceService.FoAAAAApprovalTrnReverseByEventTrxID(dsTran(0).qStkTrnID)
+                                        FendarenServices.SDFComplianceService.FoAAAAApprovalTrnReverseByEventTrxID(dsTran(0).qStkTrnID)
 
                                         ' Same flag transitions as for allocation price. They must
                                         ' be set before the save below so they are stored with the
@@ -776,7 +776,7 @@ Partial Public Class UcRSOrderData
                                             dsTran(0).OmgeoFlag = "RB"
                                         End If
 
-                                        RiskkServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
+                                        FendarenServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
 
                                         If bl = True Then
                                             SendEmailAlert()
@@ -805,13 +805,13 @@ Partial Public Class UcRSOrderData
                         ' uploaded and has breach ID "N/A".
                         Dim sOrderId As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qOrderID")
                         Dim dsTran As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
-                        dsTran = RiskkServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
+                        dsTran = FendarenServices.RadarStockService.GetFoEqtOrderDataByOrderID(sOrderId)
 
                         If dsTran.Rows.Count > 0 Then
                             dsTran(0).Remark = e.Value.ToString
                             dsTran(0).KeyInBy = SecurityManager.CurrentUser.U_ID
-                            dsTran(0).KeyInDate = RiskkServices.UtilityService.g_dtSysNow()
-                            RiskkServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
+                            dsTran(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
+                            FendarenServices.RadarStockService.UpdateFoEqtPositionTrn(dsTran)
                             RefreshGrid()
                         End If
                     End If

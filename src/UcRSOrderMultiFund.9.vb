@@ -49,7 +49,7 @@ Partial Public Class UcRSOrderMultiFund
         Catch ex As Exception
             ' If the policy does not rethrow, the function falls through and returns False, so an
             ' error counts as a failed validation.
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Function
     Private Function ValidateExchangeRate() As Boolean
@@ -66,7 +66,7 @@ Partial Public Class UcRSOrderMultiFund
 
             Return True
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Function
 
@@ -106,7 +106,7 @@ Partial Public Class UcRSOrderMultiFund
             'Reorder the bround column base on the visibility status
             SetGridColumnVisibleIndex()
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
 
@@ -120,7 +120,7 @@ Partial Public Class UcRSOrderMultiFund
             GridStockMain.DataSource = Nothing
             GridStockMain.DataSource = DT
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
 
@@ -141,7 +141,7 @@ Partial Public Class UcRSOrderMultiFund
             GridStockMain.DataSource = Nothing
             GridStockMain.DataSource = DT
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
     Private Sub RefreshDealerLimit_SingleRow(ByVal v_sFundCode As String, ByVal v_sBroker As String, ByVal v_dERate As Double, ByRef r_dUnit As Double, ByRef r_dValue As Double, ByVal v_dTranUnit As Double)
@@ -217,7 +217,7 @@ Partial Public Class UcRSOrderMultiFund
                 Next
             End If
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
     Private Function CalGridTotalTradeValue() As Double
@@ -237,7 +237,7 @@ Partial Public Class UcRSOrderMultiFund
         Catch ex As Exception
             ' If the policy does not rethrow, the function returns 0, which understates the grid
             ' total.
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Function
     Private Sub RefreshDailyThreshold()
@@ -276,7 +276,7 @@ Partial Public Class UcRSOrderMultiFund
             End If
 
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
 
@@ -318,7 +318,7 @@ Partial Public Class UcRSOrderMultiFund
 
 
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
 
@@ -339,7 +339,7 @@ Partial Public Class UcRSOrderMultiFund
         Catch ex As Exception
             ' If the policy does not rethrow, the function returns False, as if the fund were
             ' absent.
-            If ExceptionPolicy.HandleException(ex, ExceptionPolicyName.PresentationPolicy) Then Throw
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Function
 

@@ -1,15 +1,15 @@
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraTreeList.Nodes
 Imports DevExpress.XtraTreeList
-Imports RiskkServiceRef
+Imports FendarenServiceRef
 Imports DevExpress.Utils.Extensions
-Imports RiskkControls
-Imports RiskkCommonLib.RPTypeConfig
+Imports FendarenControls
+Imports FendarenCommonLib.RPTypeConfig
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
-Imports RiskkServiceRef.RS_RadarUTF.DsProUTFFo
+Imports FendarenServiceRef.RS_RadarUTF.DsProUTFFo
 Imports DevExpress.DataAccess.Native.Sql.QueryBuilder
 Imports System.ComponentModel
 Imports DevExpress.Utils.DirectXPaint
@@ -35,11 +35,11 @@ Partial Public Class UcUTFMatchingNew
                         If sTrnCode = "UP|UN" Or sTrnCode = "UI" Or sTrnCode = "UJ" Then
                             ' Single quotes in the stock code are doubled so the value stays one
                             ' SQL string literal.
-                            Me.calcFinalPrice.Value = CDbl(RiskkServices.UtilityService.GetDesc("Price",
+                            Me.calcFinalPrice.Value = CDbl(FendarenServices.UtilityService.GetDesc("Price",
                                                              "aaAAAPriceSdf", "PriceDate", Me.dtpValueDate.EditValue, " and qStockCode = '" & Replace(CStr(Me.cmbStockCode.EditValue), "'", "''") & "'"))
                         Else
 
-                            Me.calcFinalPrice.Value = CDbl(RiskkServices.UtilityService.GetDesc("Price",
+                            Me.calcFinalPrice.Value = CDbl(FendarenServices.UtilityService.GetDesc("Price",
                                                             "aaAAAPriceSdf", "PriceDate", Me.dtpValueDate.EditValue, " and qStockCode = '" & Replace(CStr(Me.cmbStockCode.EditValue), "'", "''") & "'"))
                         End If
 

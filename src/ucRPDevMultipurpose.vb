@@ -1,4 +1,4 @@
-Imports RiskkControls
+Imports FendarenControls
 Imports ObreRo.RiskkEnums
 Imports RiskkCommon
 

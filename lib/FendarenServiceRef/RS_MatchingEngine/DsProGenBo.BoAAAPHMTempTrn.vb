@@ -1,0 +1,89 @@
+' Stand-in for the BoAAAPHMTempTrn table of the typed dataset DsProGenBo (RS_MatchingEngine service reference).
+Namespace RS_MatchingEngine
+    Partial Public Class DsProGenBo
+
+        Public Class BoAAAPHMTempTrnDataTable
+            Inherits FendarenDataTable(Of BoAAAPHMTempTrnRow)
+
+            Public Sub New()
+                MyBase.New("BoAAAPHMTempTrn", "ExtFundCode", GetType(String), "qFundCode", GetType(String), "ExtStockCode", GetType(String), "qStockCode", GetType(String), "ExtUFV", GetType(Decimal), "qCPCode", GetType(String), "ValueDate", GetType(DateTime))
+            End Sub
+
+            Public Function NewBoAAAPHMTempTrnRow() As BoAAAPHMTempTrnRow
+                Return CType(NewRow(), BoAAAPHMTempTrnRow)
+            End Function
+        End Class
+
+        Public Class BoAAAPHMTempTrnRow
+            Inherits FendarenDataRow
+
+            Friend Sub New(ByVal builder As DataRowBuilder)
+                MyBase.New(builder)
+            End Sub
+
+            Public Property ExtFundCode As String
+                Get
+                    Return GetValue(Of String)("ExtFundCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("ExtFundCode") = value
+                End Set
+            End Property
+
+            Public Property ExtStockCode As String
+                Get
+                    Return GetValue(Of String)("ExtStockCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("ExtStockCode") = value
+                End Set
+            End Property
+
+            Public Property ExtUFV As Decimal
+                Get
+                    Return GetValue(Of Decimal)("ExtUFV")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("ExtUFV") = value
+                End Set
+            End Property
+
+            Public Property ValueDate As Date
+                Get
+                    Return GetValue(Of Date)("ValueDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("ValueDate") = value
+                End Set
+            End Property
+
+            Public Property qCPCode As String
+                Get
+                    Return GetValue(Of String)("qCPCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("qCPCode") = value
+                End Set
+            End Property
+
+            Public Property qFundCode As String
+                Get
+                    Return GetValue(Of String)("qFundCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("qFundCode") = value
+                End Set
+            End Property
+
+            Public Property qStockCode As String
+                Get
+                    Return GetValue(Of String)("qStockCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("qStockCode") = value
+                End Set
+            End Property
+        End Class
+
+    End Class
+End Namespace

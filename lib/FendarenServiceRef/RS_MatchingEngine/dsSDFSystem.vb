@@ -1,0 +1,13 @@
+' Stand-in for the typed dataset dsSDFSystem of the RS_MatchingEngine service reference (its tables are in dsSDFSystem.TABLE.vb).
+Namespace RS_MatchingEngine
+
+    Partial Public Class dsSDFSystem
+        Inherits DataSet
+
+        Public Sub New()
+            DataSetName = "dsSDFSystem"
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,35 @@
+' Stand-in for the BoAAANavTwrrHst table of the typed dataset DsProGenBo (RS_RadarStock service reference).
+Namespace RS_RadarStock
+    Partial Public Class DsProGenBo
+
+        Public Class BoAAANavTwrrHstDataTable
+            Inherits FendarenDataTable(Of BoAAANavTwrrHstRow)
+
+            Public Sub New()
+                MyBase.New("BoAAANavTwrrHst", "NAV", GetType(Decimal))
+            End Sub
+
+            Public Function NewBoAAANavTwrrHstRow() As BoAAANavTwrrHstRow
+                Return CType(NewRow(), BoAAANavTwrrHstRow)
+            End Function
+        End Class
+
+        Public Class BoAAANavTwrrHstRow
+            Inherits FendarenDataRow
+
+            Friend Sub New(ByVal builder As DataRowBuilder)
+                MyBase.New(builder)
+            End Sub
+
+            Public Property NAV As Decimal
+                Get
+                    Return GetValue(Of Decimal)("NAV")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("NAV") = value
+                End Set
+            End Property
+        End Class
+
+    End Class
+End Namespace

@@ -1,0 +1,13 @@
+' Stand-in for the typed dataset dsSDFBond of the RS_SDFBond service reference (its tables are in dsSDFBond.TABLE.vb).
+Namespace RS_SDFBond
+
+    Partial Public Class dsSDFBond
+        Inherits DataSet
+
+        Public Sub New()
+            DataSetName = "dsSDFBond"
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,13 @@
+' Stand-in for the typed dataset DsProRskMo of the RS_SDFCompliance service reference (its tables are in DsProRskMo.TABLE.vb).
+Namespace RS_SDFCompliance
+
+    Partial Public Class DsProRskMo
+        Inherits DataSet
+
+        Public Sub New()
+            DataSetName = "DsProRskMo"
+        End Sub
+
+    End Class
+
+End Namespace

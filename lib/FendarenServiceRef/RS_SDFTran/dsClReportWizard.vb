@@ -1,0 +1,13 @@
+' Stand-in for the typed dataset dsClReportWizard of the RS_SDFTran service reference (its tables are in dsClReportWizard.TABLE.vb).
+Namespace RS_SDFTran
+
+    Partial Public Class dsClReportWizard
+        Inherits DataSet
+
+        Public Sub New()
+            DataSetName = "dsClReportWizard"
+        End Sub
+
+    End Class
+
+End Namespace

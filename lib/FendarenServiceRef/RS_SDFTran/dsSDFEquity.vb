@@ -1,0 +1,13 @@
+' Stand-in for the typed dataset dsSDFEquity of the RS_SDFTran service reference (its tables are in dsSDFEquity.TABLE.vb).
+Namespace RS_SDFTran
+
+    Partial Public Class dsSDFEquity
+        Inherits DataSet
+
+        Public Sub New()
+            DataSetName = "dsSDFEquity"
+        End Sub
+
+    End Class
+
+End Namespace

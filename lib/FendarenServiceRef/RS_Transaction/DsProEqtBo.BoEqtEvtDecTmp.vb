@@ -1,0 +1,26 @@
+' Stand-in for the BoEqtEvtDecTmp table of the typed dataset DsProEqtBo (RS_Transaction service reference).
+Namespace RS_Transaction
+    Partial Public Class DsProEqtBo
+
+        Public Class BoEqtEvtDecTmpDataTable
+            Inherits FendarenDataTable(Of BoEqtEvtDecTmpRow)
+
+            Public Sub New()
+                MyBase.New("BoEqtEvtDecTmp", "DeclareDate", GetType(DateTime), "Delete", GetType(String), "Description", GetType(String), "ExDate", GetType(DateTime), "PayDate", GetType(DateTime), "qEvtID", GetType(String), "qStockCode", GetType(String))
+            End Sub
+
+            Public Function NewBoEqtEvtDecTmpRow() As BoEqtEvtDecTmpRow
+                Return CType(NewRow(), BoEqtEvtDecTmpRow)
+            End Function
+        End Class
+
+        Public Class BoEqtEvtDecTmpRow
+            Inherits FendarenDataRow
+
+            Friend Sub New(ByVal builder As DataRowBuilder)
+                MyBase.New(builder)
+            End Sub
+        End Class
+
+    End Class
+End Namespace

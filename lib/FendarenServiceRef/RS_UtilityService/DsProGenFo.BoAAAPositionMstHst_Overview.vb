@@ -1,0 +1,26 @@
+' Stand-in for the BoAAAPositionMstHst_Overview table of the typed dataset DsProGenFo (RS_UtilityService service reference).
+Namespace RS_UtilityService
+    Partial Public Class DsProGenFo
+
+        Public Class BoAAAPositionMstHst_OverviewDataTable
+            Inherits FendarenDataTable(Of BoAAAPositionMstHst_OverviewRow)
+
+            Public Sub New()
+                MyBase.New("BoAAAPositionMstHst_Overview")
+            End Sub
+
+            Public Function NewBoAAAPositionMstHst_OverviewRow() As BoAAAPositionMstHst_OverviewRow
+                Return CType(NewRow(), BoAAAPositionMstHst_OverviewRow)
+            End Function
+        End Class
+
+        Public Class BoAAAPositionMstHst_OverviewRow
+            Inherits FendarenDataRow
+
+            Friend Sub New(ByVal builder As DataRowBuilder)
+                MyBase.New(builder)
+            End Sub
+        End Class
+
+    End Class
+End Namespace

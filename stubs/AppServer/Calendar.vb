@@ -1,0 +1,48 @@
+' Stand-in for the application server's business calendar: working days are Monday to Friday.
+''' <summary>Business dates and rounding as the stand-in answers them.</summary>
+Public Module Calendar
+
+    ''' <summary>
+    ''' The business date of the cycle: the BizDate of its _aaAAACycleSdf row (today when none),
+    ''' moved by offset working days (-1 the last business date).
+    ''' </summary>
+    Public Function BizDate(ByVal cycle As Integer, ByVal offset As Integer) As Date
+        Dim text As String = Store.Desc("BizDate", "_aaAAACycleSdf", "qCycle", cycle.ToString())
+        Dim day As Date = If(text = "", Date.Today, CDate(Store.ToType(text, GetType(Date))))
+        Return AddWorkDays(day, offset)
+    End Function
+
+    ''' <summary>The date moved by that many working days (0: the date itself, or the next working day).</summary>
+    Public Function AddWorkDays(ByVal day As Date, ByVal days As Integer) As Date
+        Dim result As Date = day.Date
+        Dim stepDays As Integer = If(days < 0, -1, 1)
+        For i As Integer = 1 To Math.Abs(days)
+            result = result.AddDays(stepDays)
+            Do While IsWeekend(result)
+                result = result.AddDays(stepDays)
+            Loop
+        Next
+        Do While IsWeekend(result)
+            result = result.AddDays(1)
+        Loop
+        Return result
+    End Function
+
+    ''' <summary>Rounds to the decimal places: option 1 rounds up, 2 rounds down, else half away from zero.</summary>
+    Public Function Round(ByVal amount As Decimal, ByVal decimals As Integer, ByVal roundOption As Integer) As Decimal
+        Dim factor As Decimal = CDec(Math.Pow(10, Math.Max(0, decimals)))
+        Select Case roundOption
+            Case 1
+                Return Math.Ceiling(amount * factor) / factor
+            Case 2
+                Return Math.Floor(amount * factor) / factor
+            Case Else
+                Return Math.Round(amount, Math.Max(0, decimals), MidpointRounding.AwayFromZero)
+        End Select
+    End Function
+
+    Private Function IsWeekend(ByVal day As Date) As Boolean
+        Return day.DayOfWeek = DayOfWeek.Saturday OrElse day.DayOfWeek = DayOfWeek.Sunday
+    End Function
+
+End Module

@@ -1,0 +1,31 @@
+' Stand-in for the application server's AutoWizardService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_AutoWizard
+
+Namespace Services
+
+    Partial Public Class AutoWizardService
+        Implements IAutoWizardService
+
+        Public Function GetAutoWizardByID(ByVal v_sAutoWizardID As String) As dsClAutoWizard._AutoWizardDataTable Implements IAutoWizardService.GetAutoWizardByID
+            Return Rows(New dsClAutoWizard._AutoWizardDataTable)
+        End Function
+
+        Public Function GetFieldByAutoWizardID(ByVal v_sAutoWizardID As String) As dsClAutoWizard._AutoWizardFieldDataTable Implements IAutoWizardService.GetFieldByAutoWizardID
+            Return Rows(New dsClAutoWizard._AutoWizardFieldDataTable)
+        End Function
+
+        Public Function GetGroups(ByVal aw_id As String) As dsClAutoWizard._AutoWizardGroupDataTable Implements IAutoWizardService.GetGroups
+            Return Rows(New dsClAutoWizard._AutoWizardGroupDataTable)
+        End Function
+
+        Public Function GetOptionByFieldID(ByVal p1 As Integer) As dsClAutoWizard._AutoWizardOptionDataTable Implements IAutoWizardService.GetOptionByFieldID
+            Return Rows(New dsClAutoWizard._AutoWizardOptionDataTable)
+        End Function
+
+        Public Function GetAutoWizardTree() As dsClAutoWizard._AutoWizardTreeDataTable Implements IAutoWizardService.GetAutoWizardTree
+            Return Rows(New dsClAutoWizard._AutoWizardTreeDataTable)
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,72 @@
+' Stand-in for the application server's CapitalService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_CapitalService
+
+Namespace Services
+
+    Partial Public Class CapitalService
+        Implements ICapitalService
+
+        Public Function CapitalInjectionDriver(ByVal Capital As DataTable, ByRef CntSuccess As Integer) As Boolean Implements ICapitalService.CapitalInjectionDriver
+            CntSuccess = Capital.Rows.Count
+            Return True
+        End Function
+
+        Public Function CapitalInjectionToUOT(ByVal Capital As DataTable, ByRef CntSuccess As Integer) As Boolean Implements ICapitalService.CapitalInjectionToUOT
+            CntSuccess = Capital.Rows.Count
+            Return True
+        End Function
+
+        Public Function CurrencyTransactionDriver(ByVal FundCode As String, ByVal CurrencyCode As String, ByVal FI As String, ByVal BankAccNo As String, ByVal CalcAmount As Double, ByVal rtbRemarks As String, ByVal TransTypeLocal As String, ByVal CurrencyCodeFor As String, ByVal FIFor As String, ByVal BankAccNoFor As String, ByVal CalcAmountFor As Double, ByVal calcExchgRateFor As Double, ByVal TransTypeForeign As String, ByVal SettleLocal As Boolean, ByVal SettleForeign As Boolean, ByVal ItemIndex As Integer, ByVal TradeDate As Date, ByVal SettleDate As Date, ByVal SettledValueLocal As Double, ByVal SettledValueForeign As Double, ByVal CalcWSExchgRate As Double, ByVal calcExchgRateFor2 As Double, ByVal CalcWSProfit As Double) As Boolean Implements ICapitalService.CurrencyTransactionDriver
+            Return True
+        End Function
+
+        Public Sub CYDATRAWithdrawalBatchConfirmation(ByVal Capital As DataTable, ByVal bid As String) Implements ICapitalService.CYDATRAWithdrawalBatchConfirmation
+        End Sub
+
+        Public Function DeleteCYDATRAWithdrawal(ByVal qTempTrnID As Integer) As Boolean Implements ICapitalService.DeleteCYDATRAWithdrawal
+            Delete("TmpCYDATRAWithdrawalProcess", "qTempTrnID", qTempTrnID)
+            Return True
+        End Function
+
+        Public Sub GenWithdrawalFigure(ByVal Capital As DataTable, ByVal GlobalBatchNum As String) Implements ICapitalService.GenWithdrawalFigure
+        End Sub
+
+        Public Function GetCYDATRAWithdrawalByBatchID(ByVal BatchNum As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchID
+            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum))
+        End Function
+
+        Public Function GetCYDATRAWithdrawalByBatchIDNStatus(ByVal BatchNum As String, ByVal Status As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDNStatus
+            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum), "Status", KeyOrAll(Status))
+        End Function
+
+        Public Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal arg1 As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDStatusCurrency
+            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum), "SettCurr", KeyOrAll(SettCurr), "PayCurr", KeyOrAll(PayCurr))
+        End Function
+
+        Public Function GetCYDATRAWithdrawalByBatchIDToProcess(ByVal qBatchID As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDToProcess
+            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(qBatchID))
+        End Function
+
+        Public Sub UpdateReportDate(ByVal Capital As DataTable) Implements ICapitalService.UpdateReportDate
+        End Sub
+
+        Public Function UploadCYDATRAWithdrawal(ByVal Capital As DataTable, ByRef Count As Integer) As Boolean Implements ICapitalService.UploadCYDATRAWithdrawal
+            Save(Capital)
+            Count = Capital.Rows.Count
+            Return True
+        End Function
+
+        Public Sub UploadCYDATRAWithdrawalFinal(ByVal Capital As DataTable, ByVal ceBankRate As String, ByVal ceCounterRate As String, ByVal ceClientRate As String, ByVal FundCode As String, ByVal CounterParty As String) Implements ICapitalService.UploadCYDATRAWithdrawalFinal
+            Save(Capital)
+        End Sub
+
+        Public Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) Implements ICapitalService.WithdrawalApproveReject
+        End Sub
+
+        Public Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) As Boolean Implements ICapitalService.WithdrawalRequestApproveReject
+            Return True
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,488 @@
+' Stand-in for the application server's RadarPortFolioService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_RadarPortFolio
+
+Namespace Services
+
+    Partial Public Class RadarPortFolioService
+        Implements IRadarPortFolioService
+
+        Public Function AccountMovement(ByVal Startdate As Date, ByVal EndDate As Date, ByVal qFundCode As String, ByVal qFundCode2 As String, ByVal g_CurrentCompanyID As String) As DsProGenBo.sp_AccountMovementDataTable Implements IRadarPortFolioService.AccountMovement
+            Return ListRows(New DsProGenBo.sp_AccountMovementDataTable, "qFundCode", KeyOrAll(qFundCode))
+        End Function
+
+        Public Sub AddBNDMultipurposeTrn(ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal TranMethod As Integer, ByVal AccDate As Date, ByVal ValueDate As Date, ByVal ReversalDate As Date, ByVal Unit As Double, ByVal Price As Double, ByVal MeYield As Double, ByVal SCNetProceed As Double, ByVal Expenses As Double, ByVal AmortAccre As Double, ByVal PreAcq As Double, ByVal lstRemarks As String, ByVal MaturityDate As Date, ByVal ExchgRate As String, ByVal Income As String, ByVal InvType As String, ByVal arg19 As String, ByVal CPCode As String, ByVal Cost As String, ByVal Gains As String) Implements IRadarPortFolioService.AddBNDMultipurposeTrn
+        End Sub
+
+        Public Sub AddCouponCapitalisation(ByVal EventID As String, ByVal SCNetProceed As String, ByVal Expenses As String, ByVal AccDate As Date, ByVal Unit As String, ByVal Price As String, ByVal lstRemarks As String) Implements IRadarPortFolioService.AddCouponCapitalisation
+        End Sub
+
+        Public Sub AddMultiFRXTrn(ByVal DTForex As DataTable, ByVal ForexAccDate As Date) Implements IRadarPortFolioService.AddMultiFRXTrn
+            Save(DTForex)
+        End Sub
+
+        Public Sub AddMultipurposeTrn(ByVal DTHolAft As DataTable, ByVal EditType As String, ByVal ValDate As Date, ByVal AccDate As Date, ByVal Unit As Decimal, ByVal ExFaceValue As Decimal, ByVal Price As Double, ByVal Cost As Decimal, ByVal PreAcq As Decimal, ByVal Income As Decimal, ByVal Expenses As Decimal, ByVal AmortAccre As Decimal, ByVal Gains As Decimal, ByVal Impairment As Boolean, ByVal SCNetProceed As Decimal, ByVal SCNetProceed2 As Decimal, ByVal ExchgRate As Double, ByVal PurchaseYield As Double, ByVal AmortYTM As Double, ByVal RefPrice As Double, ByVal MaturityDate As Date, ByVal MatDate As Boolean, ByVal ValMethod As String, ByVal ValMethod2 As Boolean, ByVal CshAcrVal As Integer, ByVal CashAcrVal As Boolean, ByVal CPCode As String, ByVal lstRemarks As String, ByVal VoucherID As String) Implements IRadarPortFolioService.AddMultipurposeTrn
+            Save(DTHolAft)
+        End Sub
+
+        Public Sub AddNewBonusFreezeTrn(ByVal dsEXTNLPROJBO As DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable) Implements IRadarPortFolioService.AddNewBonusFreezeTrn
+            Save(dsEXTNLPROJBO)
+        End Sub
+
+        Public Sub CouponCapitaliseReverse(ByVal EditEventID As String, ByVal ReversalDate As Date, ByVal MinValue As Date, ByVal EventID As String) Implements IRadarPortFolioService.CouponCapitaliseReverse
+        End Sub
+
+        Public Sub DeleteEInvoiceCPByCPCode(ByVal CounterPartyCode As String) Implements IRadarPortFolioService.DeleteEInvoiceCPByCPCode
+            Delete("aaAAAEInvoiceCounterPartySdf", "CounterPartyCode", CounterPartyCode)
+        End Sub
+
+        Public Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal arg1 As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String) Implements IRadarPortFolioService.EInvoiceTmpInsert
+        End Sub
+
+        Public Function FENNODEX_AIMS_GenerateCAVC_Inc(ByVal DtBizDate As Date, ByVal CAVCDateFrom As String, ByVal CAVCDateTo As String, ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_AIMS_GenerateCAVC_Inc
+            Result = ""
+            Return True
+        End Function
+
+        Public Function FENNODEX_AIMS_GenerateCorpAction_Inc(ByVal DtBizDate As Date, ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_AIMS_GenerateCorpAction_Inc
+            Result = ""
+            Return True
+        End Function
+
+        Public Function FENNODEX_AIMS_GenerateNAV_Inc(ByVal DtBizDate As Date, ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_AIMS_GenerateNAV_Inc
+            Result = ""
+            Return True
+        End Function
+
+        Public Function FENNODEX_AIMS_GenerateNewSecFiltering_Inc(ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_AIMS_GenerateNewSecFiltering_Inc
+            Result = ""
+            Return True
+        End Function
+
+        Public Function FENNODEX_AIMS_GenerateTSCF_Inc(ByVal DtBizDate As Date, ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_AIMS_GenerateTSCF_Inc
+            Result = ""
+            Return True
+        End Function
+
+        Public Function FENNODEX_GetImportedTransactionProcessFlagX() As DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable Implements IRadarPortFolioService.FENNODEX_GetImportedTransactionProcessFlagX
+            Return ListRows(New DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable)
+        End Function
+
+        Public Function FENNODEX_GetImportedTransactionProcessFlagX_Count() As Integer Implements IRadarPortFolioService.FENNODEX_GetImportedTransactionProcessFlagX_Count
+            Return 0
+        End Function
+
+        Public Function FENNODEX_ProcessBloombergAIMTradeFiles(ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_ProcessBloombergAIMTradeFiles
+            Result = ""
+            Return True
+        End Function
+
+        Public Function GenAccountMov(ByVal g_CurrentCompanyID As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal Fund As String, ByVal GLCode As String, ByVal arg5 As Integer, ByVal arg6 As String) As DsProGenBo.sp_GenAccountMovementDataTable Implements IRadarPortFolioService.GenAccountMov
+            Return ListRows(New DsProGenBo.sp_GenAccountMovementDataTable, "qFundCode", KeyOrAll(Fund))
+        End Function
+
+        Public Sub GenCSVRamEcl(ByVal DtBizDate As Date) Implements IRadarPortFolioService.GenCSVRamEcl
+        End Sub
+
+        Public Function GenerateECLDiminutionReport(ByVal DtRptDate As Date) As DsProBndBo.ECLDiminutionReportDataTable Implements IRadarPortFolioService.GenerateECLDiminutionReport
+            Return ListRows(New DsProBndBo.ECLDiminutionReportDataTable)
+        End Function
+
+        Public Function GenerateSPPIPassFailReport(ByVal DtRptDate As Date) As DsProBndBo.SPPIPassFailReportDataTable Implements IRadarPortFolioService.GenerateSPPIPassFailReport
+            Return ListRows(New DsProBndBo.SPPIPassFailReportDataTable)
+        End Function
+
+        Public Function GetaaAAAEnquirySdfByID(ByVal Item As String) As dsSDFGeneral.aaAAAEnquirySdfDataTable Implements IRadarPortFolioService.GetaaAAAEnquirySdfByID
+            Return ListRows(New dsSDFGeneral.aaAAAEnquirySdfDataTable)
+        End Function
+
+        Public Function GetaaAAASqlEnqSdfByID(ByVal TemplateID As String) As dsSDFGeneral.aaAAASqlEnqSdfDataTable Implements IRadarPortFolioService.GetaaAAASqlEnqSdfByID
+            Return ListRows(New dsSDFGeneral.aaAAASqlEnqSdfDataTable)
+        End Function
+
+        Public Sub GetActiveRSPRecord() Implements IRadarPortFolioService.GetActiveRSPRecord
+        End Sub
+
+        Public Function GetBoaaaPositionMstHstByMasterFlagMasterID(ByVal FUND As Integer, ByVal qStockCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetBoaaaPositionMstHstByMasterFlagMasterID
+            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", FUND, "qStockCode", KeyOrAll(qStockCode))
+        End Function
+
+        Public Function GetBoAAAPositionTrnCPListByTradeDate(ByVal DtTradedate As Date) As DsProGenBo.BoAAAPositionTrn_CPListByTradeDate_EQTSBLDataTable Implements IRadarPortFolioService.GetBoAAAPositionTrnCPListByTradeDate
+            Return ListRows(New DsProGenBo.BoAAAPositionTrn_CPListByTradeDate_EQTSBLDataTable)
+        End Function
+
+        Public Function GetBoAAASSPIHstByDateStock(ByVal DtDate As Date, ByVal Stock As String) As DsProBndBo.BoAAASPPIHstDataTable Implements IRadarPortFolioService.GetBoAAASSPIHstByDateStock
+            Return ListRows(New DsProBndBo.BoAAASPPIHstDataTable, "qStockCode", KeyOrAll(Stock))
+        End Function
+
+        Public Function GetBonusFreezeTrnByMasterID(ByVal MstID As String) As DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable Implements IRadarPortFolioService.GetBonusFreezeTrnByMasterID
+            Return ListRows(New DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable, "qMasterID", KeyOrAll(MstID))
+        End Function
+
+        Public Function GetBonusFreezeTrnBYStockCode(ByVal FreezeStock As String) As DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable Implements IRadarPortFolioService.GetBonusFreezeTrnBYStockCode
+            Return ListRows(New DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable)
+        End Function
+
+        Public Function GetCollateralByFacilityID(ByVal qFacilityID As String) As DsProCshBo.BoCshCollateralMstTrnDataTable Implements IRadarPortFolioService.GetCollateralByFacilityID
+            Return ListRows(New DsProCshBo.BoCshCollateralMstTrnDataTable, "qFacilityID", KeyOrAll(qFacilityID))
+        End Function
+
+        Public Function GetCollateralHoldingByqFundCode(ByVal FundCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetCollateralHoldingByqFundCode
+            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode))
+        End Function
+
+        Public Function GetCorpEventAfterSplit(ByVal EventID As String, ByVal TranDate As Date, ByVal DateValue As Date, ByVal BatchFundCode As String, ByVal BatchStockCode As String, ByVal TrnCode As String) As DsProEqtBo.spGetCorpEvtSplitDataDataTable Implements IRadarPortFolioService.GetCorpEventAfterSplit
+            Return ListRows(New DsProEqtBo.spGetCorpEvtSplitDataDataTable, "EventID", KeyOrAll(EventID), "qTrnCode", KeyOrAll(TrnCode))
+        End Function
+
+        Public Function GetCorpEvtSplitList(ByVal TranDate As Date, ByVal TrnCode As String, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.v_BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetCorpEvtSplitList
+            Return ListRows(New DsProGenBo.v_BoAAAPositionTrnDataTable, "qTrnCode", KeyOrAll(TrnCode), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetDailyTrialBalancebyTBDateqFundCodeGLCode(ByVal EndDate As Date, ByVal FundCode As String, ByVal GLCode As String) As DsProGenBo.BoAAADailyTrialBalanceMstDataTable Implements IRadarPortFolioService.GetDailyTrialBalancebyTBDateqFundCodeGLCode
+            Return ListRows(New DsProGenBo.BoAAADailyTrialBalanceMstDataTable, "qFundCode", KeyOrAll(FundCode))
+        End Function
+
+        Public Function GetDataByHistoryDateNMasterID(ByVal AccDate As Date, ByVal qStockCode As String, ByVal arg2 As Integer) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetDataByHistoryDateNMasterID
+            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qStockCode", KeyOrAll(qStockCode))
+        End Function
+
+        Public Function GetDataByStockCodeWithdrawalFlag(ByVal StockCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetDataByStockCodeWithdrawalFlag
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetEInvoiceCPByCPCode(ByVal DupNewCode As String) As DsProGenGST.aaAAAEInvoiceCounterPartySdfDataTable Implements IRadarPortFolioService.GetEInvoiceCPByCPCode
+            Return ListRows(New DsProGenGST.aaAAAEInvoiceCounterPartySdfDataTable, "CounterPartyCode", KeyOrAll(DupNewCode))
+        End Function
+
+        Public Function GetEqtImpairmentHolding(ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date) As DsProGenBo.pvBoAAAPositionMstHstGetEqtImpairmentHoldingDataTable Implements IRadarPortFolioService.GetEqtImpairmentHolding
+            Return ListRows(New DsProGenBo.pvBoAAAPositionMstHstGetEqtImpairmentHoldingDataTable, "qFundCode", KeyOrAll(qFundCode), "qStockCode", KeyOrAll(qStockCode))
+        End Function
+
+        Public Function GetExpPaymentByFundNExpNDateNUploaded(ByVal FundObjID As String, ByVal ExpType As String, ByVal SubmissionDate As Date, ByVal SubmissionEndDate As Date, ByVal Status As String) As DsProGenGST.BoAAAExpPaymentTrnDataTable Implements IRadarPortFolioService.GetExpPaymentByFundNExpNDateNUploaded
+            Return ListRows(New DsProGenGST.BoAAAExpPaymentTrnDataTable)
+        End Function
+
+        Public Function GetFoAAAInstructionTrn() As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrn
+            Return ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable)
+        End Function
+
+        Public Function GetFoAAAInstructionTrnByID(ByVal qInstructionID As String) As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrnByID
+            Return ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable, "qInstructionID", KeyOrAll(qInstructionID))
+        End Function
+
+        Public Function GetFoAAAInstructionTrnByMultipleID(ByVal RepID As String) As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrnByMultipleID
+            Return ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable)
+        End Function
+
+        Public Sub GetFPXEMandateRecord() Implements IRadarPortFolioService.GetFPXEMandateRecord
+        End Sub
+
+        Public Function GetFundExpenses4TranApproval(ByVal DtBizDate As Date, ByVal GetBoBizDate As Date, ByVal BaseCurrencyCountryCode As String, ByVal Site As String) As DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable Implements IRadarPortFolioService.GetFundExpenses4TranApproval
+            Return ListRows(New DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable)
+        End Function
+
+        Public Function GetGSTAmtNServAmtbyTBDateNShortGL(ByVal MainMonth As String, ByVal LongGL As String, ByVal ShortGL As String) As DsProGenBo.pvBoAAADailyTrialBalanceMstGetGSTDataTable Implements IRadarPortFolioService.GetGSTAmtNServAmtbyTBDateNShortGL
+            Return ListRows(New DsProGenBo.pvBoAAADailyTrialBalanceMstGetGSTDataTable)
+        End Function
+
+        Public Function GetGSTByUploadFlag(ByVal arg0 As Integer) As DataTable Implements IRadarPortFolioService.GetGSTByUploadFlag
+            Return Listing("GetGSTByUploadFlag")
+        End Function
+
+        Public Function GetGSTClientSdfByClientCode(ByVal ClientCode As String) As DsProGenGST.aaAAAGSTClientSdfDataTable Implements IRadarPortFolioService.GetGSTClientSdfByClientCode
+            Return ListRows(New DsProGenGST.aaAAAGSTClientSdfDataTable, "qClientCode", KeyOrAll(ClientCode))
+        End Function
+
+        Public Function GetGSTRateSdfByCountryNDate(ByVal Country As String, ByVal EffectiveDate As Date) As DsProGenGST.aaAAAVATRateSdfDataTable Implements IRadarPortFolioService.GetGSTRateSdfByCountryNDate
+            Return ListRows(New DsProGenGST.aaAAAVATRateSdfDataTable, "Country", KeyOrAll(Country), "EffectiveDate", EffectiveDate)
+        End Function
+
+        Public Function GetGSTTrnByFundNPayDate(ByVal Fund As String, ByVal PayDateFrom As Date, ByVal PayDateTo As Date, ByVal UploadSts As Integer) As DsProGenGST.BoAAAGSTPaymentTrnDataTable Implements IRadarPortFolioService.GetGSTTrnByFundNPayDate
+            Return ListRows(New DsProGenGST.BoAAAGSTPaymentTrnDataTable, "qFundCode", KeyOrAll(Fund))
+        End Function
+
+        Public Function GetInvEvtGrpIDLookup(ByVal EvtDecID As String, ByVal Top As Integer) As DsProEqtBo.InvEventLookupDataTable Implements IRadarPortFolioService.GetInvEvtGrpIDLookup
+            Return ListRows(New DsProEqtBo.InvEventLookupDataTable)
+        End Function
+
+        Public Function GetInvEvtGrpRec(ByVal GroupID As String) As DsProEqtBo.BoAAAInvEventTrnDataTable Implements IRadarPortFolioService.GetInvEvtGrpRec
+            Return ListRows(New DsProEqtBo.BoAAAInvEventTrnDataTable)
+        End Function
+
+        Public Function GetIRSCashFlow(ByVal MasterBuyID As String) As DataTable Implements IRadarPortFolioService.GetIRSCashFlow
+            Return Listing("GetIRSCashFlow")
+        End Function
+
+        Public Function GetIRSTrnListing(ByVal FundCode As String, ByVal IRSType As String, ByVal TradeDate As Date, ByVal TradeDate2 As Date, ByVal TrnCode As String, ByVal arg5 As Boolean, ByVal arg6 As String) As DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable Implements IRadarPortFolioService.GetIRSTrnListing
+            Return ListRows(New DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable, "qFundCode", KeyOrAll(FundCode), "qTrnCode", KeyOrAll(TrnCode))
+        End Function
+
+        Public Function GetMissingBPAMRatings(ByVal DtBizDate As Date) As DataTable Implements IRadarPortFolioService.GetMissingBPAMRatings
+            Return Listing("GetMissingBPAMRatings")
+        End Function
+
+        Public Function GetModelPortfolioFundDetail(ByVal qFundCode As String) As DsProGenFo.ModelPortfolioFundDetailsDataTable Implements IRadarPortFolioService.GetModelPortfolioFundDetail
+            Return ListRows(New DsProGenFo.ModelPortfolioFundDetailsDataTable, "qFundCode", KeyOrAll(qFundCode))
+        End Function
+
+        Public Function GetModelPortfolioFundList(ByVal Model As String) As DsProGenFo.ModelPortfolioFundListDataTable Implements IRadarPortFolioService.GetModelPortfolioFundList
+            Return ListRows(New DsProGenFo.ModelPortfolioFundListDataTable)
+        End Function
+
+        Public Function GetModelPortfolioOverview() As DsProGenFo.ModelPortfolioOverviewDataTable Implements IRadarPortFolioService.GetModelPortfolioOverview
+            Return ListRows(New DsProGenFo.ModelPortfolioOverviewDataTable)
+        End Function
+
+        Public Function GetMultiPurposeCorpEvtHolding(ByVal Stock As String, ByVal HoldBasis As Integer, ByVal ValueDate As Date, ByVal AccDate As Date) As DataTable Implements IRadarPortFolioService.GetMultiPurposeCorpEvtHolding
+            Return Listing("BoAAAPositionMstHst", "qStockCode", KeyOrAll(Stock))
+        End Function
+
+        Public Function GetMultiPurposeHolding(ByVal AccDate As Date, ByVal qFundCode As String, ByVal BndStock As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetMultiPurposeHolding
+            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(qFundCode))
+        End Function
+
+        Public Sub GetPaymentGatewayRecord() Implements IRadarPortFolioService.GetPaymentGatewayRecord
+        End Sub
+
+        Public Function GetPriceChangeLimitByCorpEvtType(ByVal value As String) As DsProGenBo.pGetLimitPercentageDataTable Implements IRadarPortFolioService.GetPriceChangeLimitByCorpEvtType
+            Return ListRows(New DsProGenBo.pGetLimitPercentageDataTable)
+        End Function
+
+        Public Function GetSettByAccDate(ByVal dateValue As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ProductType As String) As DsProGenBo.pBoAAASettTranDataTable Implements IRadarPortFolioService.GetSettByAccDate
+            Return ListRows(New DsProGenBo.pBoAAASettTranDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qProductType", KeyOrAll(ProductType))
+        End Function
+
+        Public Function GetSettlementView(ByVal ProductType As String, ByVal SettleDate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementView
+            Return ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementViewbyTrnCode
+            Return ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetsettleTrnByAccDate(ByVal ToShortDateString As Date) As DsProGenBo.BoAAASettlementTrnDataTable Implements IRadarPortFolioService.GetsettleTrnByAccDate
+            Return ListRows(New DsProGenBo.BoAAASettlementTrnDataTable)
+        End Function
+
+        Public Function GetSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetSettMasterDetails
+            Return ListRows(New dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable)
+        End Function
+
+        Public Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal arg4 As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetStock
+            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qMasterID", KeyOrAll(MasterID))
+        End Function
+
+        Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal arg0 As String, ByVal arg1 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranbyAssetClassTrnCodeFundStock
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetTranByEventID(ByVal EditTrnID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranByEventID
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qEventTrxID", KeyOrAll(EditTrnID))
+        End Function
+
+        Public Function GetTranByTradeDate(ByVal DateValue As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ProductType As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranByTradeDate
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qProductType", KeyOrAll(ProductType))
+        End Function
+
+        Public Function GetTranSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetTranSettMasterDetails
+            Return ListRows(New dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable)
+        End Function
+
+        Public Function GetUnReversedTrnByTradeDateandProductType(ByVal TranDate As Date, ByVal ProductType As String) As DsProGenBo.v_BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetUnReversedTrnByTradeDateandProductType
+            Return ListRows(New DsProGenBo.v_BoAAAPositionTrnDataTable, "qProductType", KeyOrAll(ProductType))
+        End Function
+
+        Public Function GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag(ByVal SettleDate As Date, ByVal ProductType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal BrokerCode As String) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements IRadarPortFolioService.GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag
+            Return ListRows(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(BrokerCode))
+        End Function
+
+        Public Function GetUOBKHSIFlag(ByVal qFundCode As String) As DsProGenFo.SELDALIX_MstClient_GetSIDataTable Implements IRadarPortFolioService.GetUOBKHSIFlag
+            Return ListRows(New DsProGenFo.SELDALIX_MstClient_GetSIDataTable, "qFundCode", KeyOrAll(qFundCode))
+        End Function
+
+        Public Function ImportECL_StagingPolicy(ByVal DtBizDate As Date, ByRef risMsg As String, ByVal risFolder As String) As Boolean Implements IRadarPortFolioService.ImportECL_StagingPolicy
+            risMsg = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpBPAMERS_Staging(ByVal DtBizDate As Date, ByRef CheckResult As String, ByRef FilePathResult As String) As Boolean Implements IRadarPortFolioService.ImportTmpBPAMERS_Staging
+            CheckResult = ""
+            FilePathResult = ""
+            Return True
+        End Function
+
+        Public Function IRSCshFlow(ByVal FundCode As String, ByVal StockCode As String, ByVal arg2 As String, ByVal IRSType As String) As DsProDevBo.spGenIRSCashFlowDataTable Implements IRadarPortFolioService.IRSCshFlow
+            Return ListRows(New DsProDevBo.spGenIRSCashFlowDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Sub IRSDTwithLimit(ByVal dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean) Implements IRadarPortFolioService.IRSDTwithLimit
+        End Sub
+
+        Public Sub IRSFixing(ByVal DtOri As DataTable, ByVal FixDate As Date, ByVal AutoSettle As Boolean, ByVal IntInAdv As Boolean) Implements IRadarPortFolioService.IRSFixing
+        End Sub
+
+        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Integer, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Integer) As Double Implements IRadarPortFolioService.IRSInterest
+            Return 0
+        End Function
+
+        Public Function LoadFWDHoldingbyFundNStock(ByVal qFundCode As String, ByVal qStockCode As String, ByVal qMasterID As String) As DataTable Implements IRadarPortFolioService.LoadFWDHoldingbyFundNStock
+            Return Listing("BoAAAPositionMstHst", "qFundCode", KeyOrAll(qFundCode), "qStockCode", KeyOrAll(qStockCode), "qMasterID", KeyOrAll(qMasterID))
+        End Function
+
+        Public Function LoadIRSHoldingbyFundNStock(ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStockDataTable Implements IRadarPortFolioService.LoadIRSHoldingbyFundNStock
+            Return ListRows(New DsProGenBo.pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStockDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function pGetLimitPercentage() As DsProGenBo.pGetLimitPercentageDataTable Implements IRadarPortFolioService.pGetLimitPercentage
+            Return ListRows(New DsProGenBo.pGetLimitPercentageDataTable)
+        End Function
+
+        Public Function pPriceChangeCheck(ByVal StartDate As String, ByVal EndDate As String, ByVal g_CurrentCompanyID As String, ByVal FundCode As String, ByVal arg4 As String, ByVal UTFlag As Short) As DsProGenBo.pPriceChangeCheckDataTable Implements IRadarPortFolioService.pPriceChangeCheck
+            Return ListRows(New DsProGenBo.pPriceChangeCheckDataTable, "qFundCode", KeyOrAll(FundCode))
+        End Function
+
+        Public Function ReverseFWDEvent(ByVal GroupID As String, ByVal RevAccDate As Date, ByVal RevDate As Date, ByVal KeyStr As String) As Boolean Implements IRadarPortFolioService.ReverseFWDEvent
+            Return True
+        End Function
+
+        Public Function ReverseIRSEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date, ByVal CheckState As String) As Boolean Implements IRadarPortFolioService.ReverseIRSEvent
+            Return True
+        End Function
+
+        Public Function SaveFundExpensesPayment(ByVal DT As DsProGenGST.BoAAAExpPaymentTrnDataTable, ByRef ErrMsg As String) As Boolean Implements IRadarPortFolioService.SaveFundExpensesPayment
+            Save(DT)
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function SaveFundExpensesPaymentByPaymentIDAction(ByVal DT As DataTable, ByVal Message As String) As Boolean Implements IRadarPortFolioService.SaveFundExpensesPaymentByPaymentIDAction
+            Save(DT)
+            Return True
+        End Function
+
+        Public Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal arg4 As Boolean, ByVal arg5 As Boolean) As Boolean Implements IRadarPortFolioService.SaveSplitCorpEvtTrn
+            Save(DTSO)
+            Return True
+        End Function
+
+        Public Sub SELDALIX_LoadCSV_AgentMiscCommTran() Implements IRadarPortFolioService.SELDALIX_LoadCSV_AgentMiscCommTran
+        End Sub
+
+        Public Sub SELDALIX_MstClient_UpdateSI(ByVal FundCode As String) Implements IRadarPortFolioService.SELDALIX_MstClient_UpdateSI
+        End Sub
+
+        Public Sub SELDALIX_ProcessFundPrice(ByVal qStockCode As String, ByVal Price As Decimal, ByVal PriceDate As Date) Implements IRadarPortFolioService.SELDALIX_ProcessFundPrice
+        End Sub
+
+        Public Sub SELDALIX_RejectRSPOrder(ByVal arg0 As String) Implements IRadarPortFolioService.SELDALIX_RejectRSPOrder
+        End Sub
+
+        Public Sub SettReverse(ByVal qSettleID As String, ByVal ReversalDate As Date, ByVal RevDate As Date, ByVal qTrnCode As String) Implements IRadarPortFolioService.SettReverse
+        End Sub
+
+        Public Sub TemporaryqAgentCodeImport() Implements IRadarPortFolioService.TemporaryqAgentCodeImport
+        End Sub
+
+        Public Sub TranReverse(ByVal qEventTrxID As String, ByVal RevDate As Date, ByVal TradeDate As Date) Implements IRadarPortFolioService.TranReverse
+        End Sub
+
+        Public Sub Update_aaEqtFreezeTrnLog(ByVal dsFrzTrnLog As DsProEqtBo.aaEqtFreezeTrnLogDataTable) Implements IRadarPortFolioService.Update_aaEqtFreezeTrnLog
+            Save(dsFrzTrnLog)
+        End Sub
+
+        Public Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal arg2 As String, ByVal GetIPAddress As String) Implements IRadarPortFolioService.Update_Workflow_API
+        End Sub
+
+        Public Sub UpdateaaAAASqlEnqSdf(ByVal DTTemplate As dsSDFGeneral.aaAAASqlEnqSdfDataTable) Implements IRadarPortFolioService.UpdateaaAAASqlEnqSdf
+            Save(DTTemplate)
+        End Sub
+
+        Public Sub UpdateBoAAASSPIHst(ByVal DTSearch As DsProBndBo.BoAAASPPIHstDataTable) Implements IRadarPortFolioService.UpdateBoAAASSPIHst
+            Save(DTSearch)
+        End Sub
+
+        Public Sub UpdateEInvoiceCP(ByVal p_aaAAAEInvoiceCounterPartyTable As DsProGenGST.aaAAAEInvoiceCounterPartySdfDataTable) Implements IRadarPortFolioService.UpdateEInvoiceCP
+            Save(p_aaAAAEInvoiceCounterPartyTable)
+        End Sub
+
+        Public Sub UpdateFoAAAInstructionTrn(ByVal FoAAAInstructionTrnDataTable As DsProGenFo.FoAAAInstructionTrnDataTable) Implements IRadarPortFolioService.UpdateFoAAAInstructionTrn
+            Save(FoAAAInstructionTrnDataTable)
+        End Sub
+
+        Public Sub UpdateFreezeControl(ByVal Freeze As DataTable, ByVal qFacilityID As String, ByVal deAccDate As Date, ByVal arg3 As String, ByVal arg4 As Boolean) Implements IRadarPortFolioService.UpdateFreezeControl
+            Save(Freeze)
+        End Sub
+
+        Public Sub UpdateGSTClient(ByVal DT As DsProGenGST.aaAAAGSTClientSdfDataTable) Implements IRadarPortFolioService.UpdateGSTClient
+            Save(DT)
+        End Sub
+
+        Public Sub UpdateGSTRate(ByVal DT As DsProGenGST.aaAAAVATRateSdfDataTable) Implements IRadarPortFolioService.UpdateGSTRate
+            Save(DT)
+        End Sub
+
+        Public Function UpdateInvEventTrn(ByVal DT_InvEvt As DsProEqtBo.BoAAAInvEventTrnDataTable, ByVal EvtGrpID As String) As String Implements IRadarPortFolioService.UpdateInvEventTrn
+            Return Save(DT_InvEvt) & " record(s) saved."
+        End Function
+
+        Public Function UpdateIRBMNo(ByVal res As String) As String Implements IRadarPortFolioService.UpdateIRBMNo
+            Return ""
+        End Function
+
+        Public Sub UpdateMstFromSPPIHst(ByVal DtDate As Date) Implements IRadarPortFolioService.UpdateMstFromSPPIHst
+        End Sub
+
+        Public Sub UpdateMstHst_UnderlyingUpload(ByVal DateValue As Date, ByVal arg1 As Integer, ByVal DTResult As DataTable) Implements IRadarPortFolioService.UpdateMstHst_UnderlyingUpload
+            Save(DTResult)
+        End Sub
+
+        Public Sub UpdateMstWithPSECL(ByVal DtBizDate As Date, ByRef risMsg As String) Implements IRadarPortFolioService.UpdateMstWithPSECL
+            risMsg = ""
+        End Sub
+
+        Public Sub UpdateMstWithSPPI(ByVal DtBizDate As Date, ByVal str As String) Implements IRadarPortFolioService.UpdateMstWithSPPI
+        End Sub
+
+        Public Sub UpdateSettlementTrnBySettleIDForCshMaturity(ByVal SettleID As String, ByVal AdjNewProcess As Double) Implements IRadarPortFolioService.UpdateSettlementTrnBySettleIDForCshMaturity
+        End Sub
+
+        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String, ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
+            Return True
+        End Function
+
+        Public Function UpdateSettleTranByDate(ByVal DT As DsProGenBo.BoAAASettlementTrnDataTable) As Boolean Implements IRadarPortFolioService.UpdateSettleTranByDate
+            Return True
+        End Function
+
+        Public Sub UpdateSettReverse(ByVal qSettleID As String, ByVal ReversalDate As Date) Implements IRadarPortFolioService.UpdateSettReverse
+        End Sub
+
+        Public Function UpdateStockCode(ByVal OriginalStockCode As String, ByVal NewStockCode As String, ByVal UpdateBy As String, ByVal StockName As String, ByVal Description As String) As Integer Implements IRadarPortFolioService.UpdateStockCode
+            Return 0
+        End Function
+
+        Public Sub UpdateTmpFENNODEX_AIMS_TradeImport(ByVal DT As DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable) Implements IRadarPortFolioService.UpdateTmpFENNODEX_AIMS_TradeImport
+            Save(DT)
+        End Sub
+
+        Public Sub UpdateTranPayDate(ByVal qEventTrxID As String, ByVal editvalue As Date) Implements IRadarPortFolioService.UpdateTranPayDate
+        End Sub
+
+        Public Sub UpdateTranReverse(ByVal qEventTrxID As String, ByVal ReversalDate As Date) Implements IRadarPortFolioService.UpdateTranReverse
+        End Sub
+
+        Public Function GetEInvoiceCP() As DsProGenGST.aaAAAEInvoiceCounterPartySdfDataTable Implements IRadarPortFolioService.GetEInvoiceCP
+            Return ListRows(New DsProGenGST.aaAAAEInvoiceCounterPartySdfDataTable)
+        End Function
+
+        Public Function GetGSTClientSdf() As DsProGenGST.aaAAAGSTClientSdfDataTable Implements IRadarPortFolioService.GetGSTClientSdf
+            Return ListRows(New DsProGenGST.aaAAAGSTClientSdfDataTable)
+        End Function
+
+        Public Function GetGSTRateSdf() As DsProGenGST.aaAAAVATRateSdfDataTable Implements IRadarPortFolioService.GetGSTRateSdf
+            Return ListRows(New DsProGenGST.aaAAAVATRateSdfDataTable)
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,164 @@
+' Stand-in for the application server's RadarReportService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_RadarReport
+
+Namespace Services
+
+    Partial Public Class RadarReportService
+        Implements IRadarReportService
+
+        Public Function GetProcSetting(ByVal cmbProcName As String) As dsClReportWizard.aaAAARptUserRptProcSettingDataTable Implements IRadarReportService.GetProcSetting
+            Return Rows(New dsClReportWizard.aaAAARptUserRptProcSettingDataTable)
+        End Function
+
+        Public Function GetDynamicReportData(ByVal p1 As Integer, ByVal fn_GetMonthEndDate As String, ByVal p3 As String, ByVal p4 As String, ByVal GetBoBizDate As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String) As DataTable Implements IRadarReportService.GetDynamicReportData
+            Return New DataTable("GetDynamicReportData")
+        End Function
+
+        Public Function GetReportWizardRecord(ByVal v_sRepID As String) As dsSDFGeneral.aaAAARepWizSdfDataTable Implements IRadarReportService.GetReportWizardRecord
+            Return Rows(New dsSDFGeneral.aaAAARepWizSdfDataTable)
+        End Function
+
+        Public Function GetCollateParamSettingbyTaskID(ByVal v_iTaskID As Integer) As dsSDFGeneral._CollateParamSettingDataTable Implements IRadarReportService.GetCollateParamSettingbyTaskID
+            Return Rows(New dsSDFGeneral._CollateParamSettingDataTable)
+        End Function
+
+        Public Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As DataTable Implements IRadarReportService.GetCollateParambyTaskID
+            Return New DataTable("GetCollateParambyTaskID")
+        End Function
+
+        Public Sub CollateParamUpdateInsert(ByVal iTaskID As Integer, ByVal txtTaskName As String, ByVal sStandardParam As String, ByVal sType As String, ByVal sSubSearch As String, ByVal sDefValue As String, ByVal sCaption As String, ByVal cmbMailGroup As String, ByVal u_id As String, ByVal TabPage As String, ByVal sParam As String, ByVal i As Integer, ByVal Add As String, ByVal j As Integer, ByVal sOriTaskName As String) Implements IRadarReportService.CollateParamUpdateInsert
+        End Sub
+
+        Public Function GetConnectionInfo() As String Implements IRadarReportService.GetConnectionInfo
+            Return ""
+        End Function
+
+        Public Function GetReportTemplateByName(ByVal v_sRptName As String) As dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable Implements IRadarReportService.GetReportTemplateByName
+            Return Rows(New dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable)
+        End Function
+
+        Public Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal p5 As String) As Integer Implements IRadarReportService.SplitReportPreviewByKeyAndExport
+            Return 0
+        End Function
+
+        Public Function GetCollateEmailByMailGroup(ByVal ov_sMailGrp As String) As dsSDFGeneral._RptMailListDataTable Implements IRadarReportService.GetCollateEmailByMailGroup
+            Return Rows(New dsSDFGeneral._RptMailListDataTable)
+        End Function
+
+        Public Sub UpdateCollateEmail(ByVal txtMailGroup As String, ByVal txtDescription As String, ByVal sEmail As String, ByVal sMail As String, ByVal CmbType As String) Implements IRadarReportService.UpdateCollateEmail
+        End Sub
+
+        Public Sub InsertCollateEmail(ByVal txtMailGroup As String, ByVal txtDescription As String, ByVal sEmail As String, ByVal CmbType As String) Implements IRadarReportService.InsertCollateEmail
+        End Sub
+
+        Public Sub DeleteCollateEmail(ByVal txtMailGroup As String) Implements IRadarReportService.DeleteCollateEmail
+        End Sub
+
+        Public Sub ReportTrack(ByVal edit As String, ByVal dt As DataTable) Implements IRadarReportService.ReportTrack
+        End Sub
+
+        Public Function GetUserList() As DataTable Implements IRadarReportService.GetUserList
+            Return New DataTable("GetUserList")
+        End Function
+
+        Public Sub UserReportSecurityAssign(ByVal cmbRptName As String, ByVal sEditors As String, ByVal sViewers As String) Implements IRadarReportService.UserReportSecurityAssign
+        End Sub
+
+        Public Function GetUserDefinedReportList(ByVal edit As String) As DataTable Implements IRadarReportService.GetUserDefinedReportList
+            Return New DataTable("GetUserDefinedReportList")
+        End Function
+
+        Public Sub SaveUserDefinedRptFile(ByVal Name As String, ByVal sSQL As String) Implements IRadarReportService.SaveUserDefinedRptFile
+        End Sub
+
+        Public Function GetReportWizardTreeWithPermission(ByVal u_id As String) As dsClReportWizard._ReportWizardTreeDataTable Implements IRadarReportService.GetReportWizardTreeWithPermission
+            Return Rows(New dsClReportWizard._ReportWizardTreeDataTable)
+        End Function
+
+        Public Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As String Implements IRadarReportService.StartExportSupportJob
+            Return ""
+        End Function
+
+        Public Function GetExportSupportJobStatus(ByVal sJobId As String) As String Implements IRadarReportService.GetExportSupportJobStatus
+            Return ""
+        End Function
+
+        Public Sub CleanupExportSupportJobFile(ByVal jobId As String, ByVal g_CurrentCompanyID As String) Implements IRadarReportService.CleanupExportSupportJobFile
+        End Sub
+
+        Public Function ExportSupportData(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String) As DataSet Implements IRadarReportService.ExportSupportData
+            Return New DataSet("ExportSupportData")
+        End Function
+
+        Public Function GetUnGroupedReport() As dsSDFGeneral.paaAAARepWizSDFSelectUngroupReportIDDataTable Implements IRadarReportService.GetUnGroupedReport
+            Return Rows(New dsSDFGeneral.paaAAARepWizSDFSelectUngroupReportIDDataTable)
+        End Function
+
+        Public Function RemoveReportGroup(ByVal iID As Integer) As Boolean Implements IRadarReportService.RemoveReportGroup
+            Return False
+        End Function
+
+        Public Sub SaveReportGroup(ByVal dtGroup As dsSDFGeneral._ReportWizardTreeDataTable, ByVal dtList As DataTable) Implements IRadarReportService.SaveReportGroup
+            Save(dtGroup)
+        End Sub
+
+        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As DataTable Implements IRadarReportService.GetRptDataDependencyList
+            Return New DataTable("GetRptDataDependencyList")
+        End Function
+
+        Public Sub UpdateRptType(ByVal cmbRptType As String, ByVal txtRptTypeDesc As String, ByVal TableName As String) Implements IRadarReportService.UpdateRptType
+        End Sub
+
+        Public Sub DeleteRptType(ByVal cmbRptType As String) Implements IRadarReportService.DeleteRptType
+        End Sub
+
+        Public Function GetReportType(ByVal cmbRptType As String) As DataTable Implements IRadarReportService.GetReportType
+            Return New DataTable("GetReportType")
+        End Function
+
+        Public Sub CreateRptTemplate(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String) Implements IRadarReportService.CreateRptTemplate
+        End Sub
+
+        Public Sub DeleteRptTemplate(ByVal p1 As String) Implements IRadarReportService.DeleteRptTemplate
+        End Sub
+
+        Public Sub SaveProcSetting(ByVal cmbProcName As String, ByVal CmbProcType As String, ByVal MemoQuery As String, ByVal str_Param As String, ByVal str_AutoValue As String, ByVal str_Path As String, ByVal str_Template As String, ByVal str_FileType As String, ByVal str_DefValue As String, ByVal str_CaptionValue As String) Implements IRadarReportService.SaveProcSetting
+        End Sub
+
+        Public Sub DeleteProcSetting(ByVal cmbProcName As String) Implements IRadarReportService.DeleteProcSetting
+        End Sub
+
+        Public Sub UserReportParamTag(ByVal cmbRptName As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String) Implements IRadarReportService.UserReportParamTag
+        End Sub
+
+        Public Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal p10 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportWizardRecord
+        End Sub
+
+        Public Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal p5 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportTableRecord
+        End Sub
+
+        Public Function GetaaAAARptQuerySdfByRepID(ByVal dxDefault As String) As DataTable Implements IRadarReportService.GetaaAAARptQuerySdfByRepID
+            Return New DataTable("GetaaAAARptQuerySdfByRepID")
+        End Function
+
+        Public Sub DeleteReportWizardRecord(ByVal CmbRptID As String) Implements IRadarReportService.DeleteReportWizardRecord
+        End Sub
+
+        Public Sub DeleteReportTableRecord(ByVal CmbRptID As String) Implements IRadarReportService.DeleteReportTableRecord
+        End Sub
+
+        Public Function GenerateDailySchedulerReport(ByVal cmbExportType As String, ByVal dtpStartdate As String, ByVal v_sErr As String) As Boolean Implements IRadarReportService.GenerateDailySchedulerReport
+            Return False
+        End Function
+
+        Public Function GetDxReportTreeListWithPermission(ByVal u_id As String) As dsClReportWizard._ReportWizardTreeDataTable Implements IRadarReportService.GetDxReportTreeListWithPermission
+            Return Rows(New dsClReportWizard._ReportWizardTreeDataTable)
+        End Function
+
+        Public Function GetReportPathByRepID(ByVal crRSBrokerConfirmationAllTran As String) As String Implements IRadarReportService.GetReportPathByRepID
+            Return ""
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,478 @@
+' Stand-in for the application server's RadarStockService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_RadarStock
+
+Namespace Services
+
+    Partial Public Class RadarStockService
+        Implements IRadarStockService
+
+        Public Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal arg4 As Boolean) Implements IRadarStockService.AddRTCOrder
+        End Sub
+
+        Public Function CheckExistStrategyOrder() As Boolean Implements IRadarStockService.CheckExistStrategyOrder
+            Return True
+        End Function
+
+        Public Function CheckExistWithdrawalOrder(ByVal FundCode As String) As Boolean Implements IRadarStockService.CheckExistWithdrawalOrder
+            Return True
+        End Function
+
+        Public Function CheckPendingPoolAllocationCount() As Integer Implements IRadarStockService.CheckPendingPoolAllocationCount
+            Return 0
+        End Function
+
+        Public Sub ClearOutdatedManualEvent(ByVal LstBoBizDate As Date) Implements IRadarStockService.ClearOutdatedManualEvent
+        End Sub
+
+        Public Sub DeleteAllCTMDownloadByBrokerByCycle(ByVal qCPCode As String, ByVal LocalForeign As Integer) Implements IRadarStockService.DeleteAllCTMDownloadByBrokerByCycle
+        End Sub
+
+        Public Sub DeleteAllFoEqtPositionTrn() Implements IRadarStockService.DeleteAllFoEqtPositionTrn
+        End Sub
+
+        Public Sub DeleteAllTran() Implements IRadarStockService.DeleteAllTran
+        End Sub
+
+        Public Sub DeleteManualEventByEvtID(ByVal qEvtID As String) Implements IRadarStockService.DeleteManualEventByEvtID
+            Delete("BoEqtEvtDeclareManualTrn", "qEvtID", qEvtID)
+        End Sub
+
+        Public Sub DeleteMarginByDateStockNCat(ByVal HistoryDate As Date, ByVal qStockCode As String, ByVal StockCategory As String, ByVal Currency As String) Implements IRadarStockService.DeleteMarginByDateStockNCat
+            Delete("aaAAASecurityMarginCatSdf", "HistoryDate", HistoryDate, "qStockCode", qStockCode, "StockCategory", StockCategory, "Currency", Currency)
+        End Sub
+
+        Public Sub DeletePoolAllocationByStock_TrnCode(ByVal Stock As String, ByVal SS As String) Implements IRadarStockService.DeletePoolAllocationByStock_TrnCode
+        End Sub
+
+        Public Sub DeleteStrategyOrders() Implements IRadarStockService.DeleteStrategyOrders
+        End Sub
+
+        Public Sub DeleteWithdrawalOrders(ByVal FundCode As String) Implements IRadarStockService.DeleteWithdrawalOrders
+        End Sub
+
+        Public Sub GenerateAdhocBuyOrder(ByVal DTFundListWithCash As DsProEqtFo.GenFundListWithCashAvailableDataTable, ByVal Sec As String, ByVal Quantity As String, ByVal nPerFund As Double, ByVal LastPrice As String) Implements IRadarStockService.GenerateAdhocBuyOrder
+        End Sub
+
+        Public Sub GenerateAdhocSellOrder(ByVal ChkCmbStrategy As String, ByVal StockCode As String, ByVal SellQtyAmt As Double, ByVal SellQty As Double) Implements IRadarStockService.GenerateAdhocSellOrder
+        End Sub
+
+        Public Sub GenerateFullWithdrawalOrders(ByVal FundCode As String) Implements IRadarStockService.GenerateFullWithdrawalOrders
+        End Sub
+
+        Public Function GenFundListWithCashAvailable(ByVal ChkCmbStrategy As String, ByVal Sec As String) As DsProEqtFo.GenFundListWithCashAvailableDataTable Implements IRadarStockService.GenFundListWithCashAvailable
+            Return ListRows(New DsProEqtFo.GenFundListWithCashAvailableDataTable, "qStockCode", KeyOrAll(Sec))
+        End Function
+
+        Public Function GetAvgCostFCEQT_ByDateFundGrpStock(ByVal GetBoBizDate As Date, ByVal FundGrpCode As String, ByVal qStockCode As String) As Double Implements IRadarStockService.GetAvgCostFCEQT_ByDateFundGrpStock
+            Return 0
+        End Function
+
+        Public Function GetAvgCostSCByAllFundDateStock(ByVal GetBoBizDate As Date, ByVal Stock As String) As Double Implements IRadarStockService.GetAvgCostSCByAllFundDateStock
+            Return 0
+        End Function
+
+        Public Function GetAvgCostSCByDateFundStock(ByVal GetBoBizDate As Date, ByVal qFundCode As String, ByVal StockCode As String) As Double Implements IRadarStockService.GetAvgCostSCByDateFundStock
+            Return 0
+        End Function
+
+        Public Function GetBloombergExport(ByVal Stock As String) As DsProEqtFo.BloombergOrderExportDataTable Implements IRadarStockService.GetBloombergExport
+            Return ListRows(New DsProEqtFo.BloombergOrderExportDataTable, "qStockCode", KeyOrAll(Stock))
+        End Function
+
+        Public Function GetBrokerViewByStockCode(ByVal StockCode As String) As DsProEqtFo.sp_FoEqtHoldingMst_BrokerViewDataTable Implements IRadarStockService.GetBrokerViewByStockCode
+            Return ListRows(New DsProEqtFo.sp_FoEqtHoldingMst_BrokerViewDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetCalBrokerageFee(ByVal BlockType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal CPCode As String, ByVal MarriedDeal As String, ByVal SpecRate As Decimal, ByVal Amount As Decimal, ByVal NetAmount As Decimal, ByVal Quantity As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalBrokerageFee
+            Return 0
+        End Function
+
+        Public Function GetCalClearingFee(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalClearingFee
+            Return 0
+        End Function
+
+        Public Function GetCalSalesTax(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalSalesTax
+            Return 0
+        End Function
+
+        Public Function GetCalStampDutyFee(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal ERate As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalStampDutyFee
+            Return 0
+        End Function
+
+        Public Function GetCalTransactionLevy(ByVal BuySell As String, ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalTransactionLevy
+            Return 0
+        End Function
+
+        Public Function GetCalVATF(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalVATF
+            Return 0
+        End Function
+
+        Public Function GetCTMDownloadTradeCountByBrokerByCycle(ByVal qCPCode As String, ByVal LocalForeign As Integer) As Integer Implements IRadarStockService.GetCTMDownloadTradeCountByBrokerByCycle
+            Return 0
+        End Function
+
+        Public Function GetCurrentHolding(ByVal FundCode As String, ByVal StockCode As String) As Double Implements IRadarStockService.GetCurrentHolding
+            Return 0
+        End Function
+
+        Public Function GetCurrentPurchaseLevel(ByVal DtTradeDate As Date) As Double Implements IRadarStockService.GetCurrentPurchaseLevel
+            Return 0
+        End Function
+
+        Public Function GetCurrentThresholdTierAmt() As Double Implements IRadarStockService.GetCurrentThresholdTierAmt
+            Return 0
+        End Function
+
+        Public Function GetExchangeByStockCode(ByVal StockCode As String) As String Implements IRadarStockService.GetExchangeByStockCode
+            Return Desc("Exchange", "aaAAASecuritySdf", "qStockCode", StockCode)
+        End Function
+
+        Public Function GetExchangeRateMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal BuySell As String, ByVal DtTradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateMultiFund
+            Return DT
+        End Function
+
+        Public Function GetExchangeRateSingleFund(ByVal DT As DataTable, ByVal FundCode As String, ByVal TradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateSingleFund
+            Return DT
+        End Function
+
+        Public Function GetExchangeRateSingleRow(ByVal DT As DataTable, ByVal FundCode As String, ByVal qStockCode As String, ByVal TradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateSingleRow
+            Return DT
+        End Function
+
+        Public Function GetFoEqtAmendmentStockList() As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable Implements IRadarStockService.GetFoEqtAmendmentStockList
+            Return ListRows(New DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable)
+        End Function
+
+        Public Function GetFoEqtCancellationStockList_CD() As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable Implements IRadarStockService.GetFoEqtCancellationStockList_CD
+            Return ListRows(New DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable)
+        End Function
+
+        Public Function GetFoEqtCombinationStockList() As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable Implements IRadarStockService.GetFoEqtCombinationStockList
+            Return ListRows(New DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable)
+        End Function
+
+        Public Function GetFoEqtOrderByAlloBreachID(ByVal BreachID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderByAlloBreachID
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+        End Function
+
+        Public Function GetFoEqtOrderByOrderBreachID(ByVal BreachID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderByOrderBreachID
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+        End Function
+
+        Public Function GetFoEqtOrderData_BrokerByStock(ByVal Stock As String) As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectByBrokerDataTable Implements IRadarStockService.GetFoEqtOrderData_BrokerByStock
+            Return ListRows(New DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectByBrokerDataTable, "qStockCode", KeyOrAll(Stock))
+        End Function
+
+        Public Function GetFoEqtOrderDataByAmendment_CD(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByAmendment_CD
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetFoEqtOrderDataByCancellation_CD(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByCancellation_CD
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetFoEqtOrderDataByOrderID(ByVal OrderId As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByOrderID
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qOrderID", KeyOrAll(OrderId))
+        End Function
+
+        Public Function GetFoEqtOrderDataByOrdGrpID(ByVal OrderGrpID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByOrdGrpID
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "OrderGrpID", KeyOrAll(OrderGrpID))
+        End Function
+
+        Public Function GetFoEqtOrderDataByReAllocation_CD(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByReAllocation_CD
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetFoEqtOrderDataByStock_Broker_TranType(ByVal Stock As String, ByVal Broker As String, ByVal SS As Integer) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByStock_Broker_TranType
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(Stock), "qCPCode", KeyOrAll(Broker))
+        End Function
+
+        Public Function GetFoEqtOrderDataByStockCode_Allo_CD(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByStockCode_Allo_CD
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetFoEqtOrderStockList_CD() As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable Implements IRadarStockService.GetFoEqtOrderStockList_CD
+            Return ListRows(New DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal arg0 As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable Implements IRadarStockService.GetFoEqtPositionMst_BrokerByStartFlag
+            Return ListRows(New DsProEqtFo.FoEqtPositionMst_BrokerDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionTrn_CTM_Broker_Date_Cycle(ByVal qCPCode As String, ByVal DtTradeDate As Date, ByVal LocalForeign As Integer) As DsProEqtFo.FoEqtPositionTrn_CTMDataTable Implements IRadarStockService.GetFoEqtPositionTrn_CTM_Broker_Date_Cycle
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrn_CTMDataTable, "qCPCode", KeyOrAll(qCPCode))
+        End Function
+
+        Public Function GetFoEqtPositionTrnByActive() As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByActive
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionTrnByAll_F(ByVal Stock As String, ByVal OmnibusGroup As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByAll_F
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(Stock))
+        End Function
+
+        Public Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As Integer, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByFundStockCP
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qFundCode", KeyOrAll(qFundCode), "qStockCode", qStockCode, "qCPCode", KeyOrAll(CounterParty))
+        End Function
+
+        Public Function GetFoEqtPositionTrnByMultipleStkTrnID(ByVal SelectedTranList As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByMultipleStkTrnID
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionTrnByOrdGrpID_OmnibusFundGrpCode(ByVal qBlockID As String, ByVal qFundCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByOrdGrpID_OmnibusFundGrpCode
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qFundCode", KeyOrAll(qFundCode))
+        End Function
+
+        Public Function GetFoEqtPositionTrnByqStkTrnID(ByVal qAllocationID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByqStkTrnID
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionTrnByStockCode(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByStockCode
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetFoEqtPositionTrnByStockCode_Active(ByVal Stock As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByStockCode_Active
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(Stock))
+        End Function
+
+        Public Function GetFoEqtPositionTrnForTranApproval(ByVal CAClass As String, ByVal DtBizDate As Date) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnForTranApproval
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionTrnHstByOrdGrpID_OmnibusFundGrpCode(ByVal qBlockID As String, ByVal qFundCode As String) As DsProEqtFo.FoEqtPositionTrnHstDataTable Implements IRadarStockService.GetFoEqtPositionTrnHstByOrdGrpID_OmnibusFundGrpCode
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnHstDataTable, "qFundCode", KeyOrAll(qFundCode))
+        End Function
+
+        Public Function GetFoEqtPositionTrnHstByqStkTrnID(ByVal qAllocationID As String) As DsProEqtFo.FoEqtPositionTrnHstDataTable Implements IRadarStockService.GetFoEqtPositionTrnHstByqStkTrnID
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnHstDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionTrnPoolAllocationList(ByVal StockCode As String, ByVal TransactionType As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnPoolAllocationList
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetFoEqtPriceAlertSdfByUser(ByVal U_ID As String) As DsProEqtFo.FoEqtPriceAlertSdfDataTable Implements IRadarStockService.GetFoEqtPriceAlertSdfByUser
+            Return ListRows(New DsProEqtFo.FoEqtPriceAlertSdfDataTable, "U_ID", KeyOrAll(U_ID))
+        End Function
+
+        Public Function GetFoEqtPriceAlertSdfByUserByStock(ByVal U_ID As String, ByVal SecCode As String) As DsProEqtFo.FoEqtPriceAlertSdfDataTable Implements IRadarStockService.GetFoEqtPriceAlertSdfByUserByStock
+            Return ListRows(New DsProEqtFo.FoEqtPriceAlertSdfDataTable, "U_ID", KeyOrAll(U_ID), "qStockCode", KeyOrAll(SecCode))
+        End Function
+
+        Public Function GetFoEqtReAllocationStockList_CD() As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable Implements IRadarStockService.GetFoEqtReAllocationStockList_CD
+            Return ListRows(New DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable)
+        End Function
+
+        Public Function GetFoTransByFundGrp(ByVal FundGrpCode As String, ByVal IndexBenchmark As String) As DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable Implements IRadarStockService.GetFoTransByFundGrp
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable, "qFundGrpCode", KeyOrAll(FundGrpCode))
+        End Function
+
+        Public Function GetFundCashAvailable(ByVal FundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetFundCashAvailable
+            Return 0
+        End Function
+
+        Public Function GetFundsByFundGrp(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByFundGrp
+            Return Listing("aaAAAFundSdf")
+        End Function
+
+        Public Function GetFundsByManager(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByManager
+            Return Listing("aaAAAFundSdf")
+        End Function
+
+        Public Function GetFundsByStrategy(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByStrategy
+            Return Listing("aaAAAFundSdf")
+        End Function
+
+        Public Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal arg2 As String, ByVal Exchange As String) As DataTable Implements IRadarStockService.GetFundValidBrokers
+            Return Listing("aaAAACounterPartySdf", "qCPType", "1")
+        End Function
+
+        Public Function GetLatestLimitEngine(ByVal BS As String, ByVal arg1 As String, ByVal OrderPrice As Double, ByVal Stock As String, ByVal DT As DataTable, ByVal SaveCheck As Boolean, ByVal arg6 As Boolean) As DataTable Implements IRadarStockService.GetLatestLimitEngine
+            Return DT
+        End Function
+
+        Public Function GetLatestLimitEngineSingleRow(ByVal DT As DataTable, ByVal FundCode As String, ByVal Stock As String) As DataTable Implements IRadarStockService.GetLatestLimitEngineSingleRow
+            Return DT
+        End Function
+
+        Public Function GetLatestLimitEngineSingleRow_Batch(ByVal DT As DataTable, ByVal FundCode As String, ByVal Stock As String) As DataTable Implements IRadarStockService.GetLatestLimitEngineSingleRow_Batch
+            Return DT
+        End Function
+
+        Public Function GetLimitBreachesMultiFund(ByVal DT As DataTable, ByVal Stock As String, ByVal Tran As String, ByVal FinalPrice As String, ByVal arg4 As String) As DataTable Implements IRadarStockService.GetLimitBreachesMultiFund
+            Return DT
+        End Function
+
+        Public Function GetLimitBreachesSingleFund(ByVal DT As DataTable, ByVal FundCode As String) As DataTable Implements IRadarStockService.GetLimitBreachesSingleFund
+            Return DT
+        End Function
+
+        Public Function GetManualByEventID(ByVal qEvtID As String) As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable Implements IRadarStockService.GetManualByEventID
+            Return ListRows(New DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable, "qEvtID", KeyOrAll(qEvtID))
+        End Function
+
+        Public Function GetManualbyExDate(ByVal LstBoBizDate As Date) As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable Implements IRadarStockService.GetManualbyExDate
+            Return ListRows(New DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable)
+        End Function
+
+        Public Function GetManualbyUploadDate(ByVal LstBoBizDate As Date) As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable Implements IRadarStockService.GetManualbyUploadDate
+            Return ListRows(New DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable)
+        End Function
+
+        Public Function GetMarginByDateStockNCat(ByVal DateValue As Date, ByVal StockCode As String, ByVal Category As String, ByVal Currency As String) As dsSDFEquity.aaAAASecurityMarginCatSdfDataTable Implements IRadarStockService.GetMarginByDateStockNCat
+            Return ListRows(New dsSDFEquity.aaAAASecurityMarginCatSdfDataTable, "qStockCode", KeyOrAll(StockCode), "Currency", KeyOrAll(Currency))
+        End Function
+
+        Public Function GetMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date, ByVal ProductType As String, ByVal IndexBenchmark As String) As DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable Implements IRadarStockService.GetMstFundView
+            Return ListRows(New DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable, "qFundGrpCode", KeyOrAll(FundGrpCode), "qProductType", KeyOrAll(ProductType))
+        End Function
+
+        Public Function GetMstStockView(ByVal StockCode As String, ByVal GetBoBizDate As Date) As DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable Implements IRadarStockService.GetMstStockView
+            Return ListRows(New DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetNAVByFund(ByVal FundCode As String) As Decimal Implements IRadarStockService.GetNAVByFund
+            Return 0
+        End Function
+
+        Public Function GetNAVTWRRByFundDate(ByVal GetBoBizDate As Date, ByVal qFundCode As String) As DsProGenBo.BoAAANavTwrrHstDataTable Implements IRadarStockService.GetNAVTWRRByFundDate
+            Return ListRows(New DsProGenBo.BoAAANavTwrrHstDataTable, "qFundCode", KeyOrAll(qFundCode))
+        End Function
+
+        Public Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal arg1 As Boolean) As DataTable Implements IRadarStockService.GetOrderDataTableForAllocation
+            Return Listing("FoEqtPositionTrn")
+        End Function
+
+        Public Function GetOrderDataTableForAmendment(ByVal RefNo As String) As DataTable Implements IRadarStockService.GetOrderDataTableForAmendment
+            Return Listing("FoEqtPositionTrn", "qOrderID", KeyOrAll(RefNo))
+        End Function
+
+        Public Function GetPoolFundAllocationSummary() As DsProEqtFo.PoolFundAllocationSummaryDataTable Implements IRadarStockService.GetPoolFundAllocationSummary
+            Return ListRows(New DsProEqtFo.PoolFundAllocationSummaryDataTable)
+        End Function
+
+        Public Function GetPoolFundCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal Implements IRadarStockService.GetPoolFundCashAvailable
+            Return 0
+        End Function
+
+        Public Function GetPoolFundCashAvailableListing(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing
+            Return ListRows(New DsProEqtFo.PoolFundCashAvailable_ListingDataTable)
+        End Function
+
+        Public Function GetPoolFundCashAvailableListing_Sell(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing_Sell
+            Return ListRows(New DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetPoolRTCCurrentHolding(ByVal qFundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetPoolRTCCurrentHolding
+            Return 0
+        End Function
+
+        Public Function GetPoolRTCFundView(ByVal FundCode As String) As DsProEqtFo.PoolRTCFundViewDataTable Implements IRadarStockService.GetPoolRTCFundView
+            Return ListRows(New DsProEqtFo.PoolRTCFundViewDataTable, "qFundCode", KeyOrAll(FundCode))
+        End Function
+
+        Public Function GetPriceAlertView(ByVal FundCode As String, ByVal arg1 As Boolean, ByVal U_ID As String) As DsProEqtFo.sp_GetPriceAlertViewDataTable Implements IRadarStockService.GetPriceAlertView
+            Return ListRows(New DsProEqtFo.sp_GetPriceAlertViewDataTable, "qFundCode", KeyOrAll(FundCode), "U_ID", KeyOrAll(U_ID))
+        End Function
+
+        Public Function GetRadarStockOrderByFund_View(ByVal FundCode As String) As DataTable Implements IRadarStockService.GetRadarStockOrderByFund_View
+            Return Listing("FoEqtPositionTrn", "qFundCode", KeyOrAll(FundCode))
+        End Function
+
+        Public Function GetRTCHoldingSummary(ByVal ChkCmbStrategy As String, ByVal FundCode As String) As DsProEqtFo.GetRTCHoldingSummaryDataTable Implements IRadarStockService.GetRTCHoldingSummary
+            Return ListRows(New DsProEqtFo.GetRTCHoldingSummaryDataTable, "qFundCode", KeyOrAll(FundCode))
+        End Function
+
+        Public Function GetRTCOrderList(ByVal StockCode As String) As DsProEqtFo.RTCOrderListDataTable Implements IRadarStockService.GetRTCOrderList
+            Return ListRows(New DsProEqtFo.RTCOrderListDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetSettlementLength(ByVal StockCode As String) As Integer Implements IRadarStockService.GetSettlementLength
+            Return CInt(Val(Desc("SettlementLeg", "aaAAAExchangeSdf", "qExchgCode", Desc("Exchange", "aaAAASecuritySdf", "qStockCode", StockCode))))
+        End Function
+
+        Public Function GetSingleStockPriceSingleFund(ByVal StockCode As String, ByVal FundCode As String) As Decimal Implements IRadarStockService.GetSingleStockPriceSingleFund
+            Return 0
+        End Function
+
+        Public Function GetStockDetails(ByVal Stock As String, ByVal BuySell As String) As DataTable Implements IRadarStockService.GetStockDetails
+            Return Listing("aaAAASecuritySdf", "qStockCode", KeyOrAll(Stock))
+        End Function
+
+        Public Function GetSubPoolFundAllocationView(ByVal StockCode As String, ByVal BuySell As String) As DsProEqtFo.sp_PoolSubPoolAllocationDataTable Implements IRadarStockService.GetSubPoolFundAllocationView
+            Return ListRows(New DsProEqtFo.sp_PoolSubPoolAllocationDataTable, "qStockCode", KeyOrAll(StockCode))
+        End Function
+
+        Public Function GetSubPoolFundCashAvailableOrHolding(ByVal StockCode As String, ByVal BuySell As String) As Decimal Implements IRadarStockService.GetSubPoolFundCashAvailableOrHolding
+            Return 0
+        End Function
+
+        Public Function GetTotalNAVByFundGrpDate(ByVal BoBizDate As Date, ByVal FundGrpCode As String) As Double Implements IRadarStockService.GetTotalNAVByFundGrpDate
+            Return 0
+        End Function
+
+        Public Function GetVetoMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal arg2 As Boolean) As DataTable Implements IRadarStockService.GetVetoMultiFund
+            Return DT
+        End Function
+
+        Public Function ImportManualEventDec(ByRef ErrMsgImp As String) As Boolean Implements IRadarStockService.ImportManualEventDec
+            ErrMsgImp = ""
+            Return True
+        End Function
+
+        Public Function SaveOrderSingleFund(ByVal DT As DataTable, ByVal FundCode As String) As Boolean Implements IRadarStockService.SaveOrderSingleFund
+            Save(DT)
+            Return True
+        End Function
+
+        Public Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal arg2 As String, ByVal ExchangeRate As Double) As Boolean Implements IRadarStockService.SaveRTCAllocation
+            Save(tableValue)
+            Return True
+        End Function
+
+        Public Sub UpdateAllocatedPoolTradeByMultipleStkTrnID(ByVal SelectedTranList As String) Implements IRadarStockService.UpdateAllocatedPoolTradeByMultipleStkTrnID
+        End Sub
+
+        Public Sub UpdateBoEqtEvtDeclareManualTrn(ByVal DT As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable) Implements IRadarStockService.UpdateBoEqtEvtDeclareManualTrn
+            Save(DT)
+        End Sub
+
+        Public Sub UpdateEqtPositionMst_Broker(ByVal dsHolding As DsProEqtFo.FoEqtPositionMst_BrokerDataTable) Implements IRadarStockService.UpdateEqtPositionMst_Broker
+            Save(dsHolding)
+        End Sub
+
+        Public Sub UpdateFoEqtBatchTran(ByVal FoEqtBatchTrnDetails As DsProEqtFo.FoEqtBatchTrnDataTable) Implements IRadarStockService.UpdateFoEqtBatchTran
+        End Sub
+
+        Public Function UpdateFoEqtPositionTrn(ByVal OrderData As DsProEqtFo.FoEqtPositionTrnDataTable) As Boolean Implements IRadarStockService.UpdateFoEqtPositionTrn
+            Save(OrderData)
+            Return True
+        End Function
+
+        Public Sub UpdateFoEqtPositionTrnHst(ByVal FO_Radar_AllocEqt_Hst As DsProEqtFo.FoEqtPositionTrnHstDataTable) Implements IRadarStockService.UpdateFoEqtPositionTrnHst
+            Save(FO_Radar_AllocEqt_Hst)
+        End Sub
+
+        Public Sub UpdateFoEqtPriceAlertSdf(ByVal FoEqtPriceAlertSdf As DsProEqtFo.FoEqtPriceAlertSdfDataTable) Implements IRadarStockService.UpdateFoEqtPriceAlertSdf
+            Save(FoEqtPriceAlertSdf)
+        End Sub
+
+        Public Sub UpdateSecurityMarginCat(ByVal DT As dsSDFEquity.aaAAASecurityMarginCatSdfDataTable) Implements IRadarStockService.UpdateSecurityMarginCat
+            Save(DT)
+        End Sub
+
+        Public Function GenerateStrategyOrder() As Boolean Implements IRadarStockService.GenerateStrategyOrder
+            Return True
+        End Function
+
+        Public Function GetPoolOrderSummary() As DsProEqtFo.PoolOrderSummaryDataTable Implements IRadarStockService.GetPoolOrderSummary
+            Return ListRows(New DsProEqtFo.PoolOrderSummaryDataTable)
+        End Function
+
+        Public Function GetFoEqtBatchTrn() As DsProEqtFo.FoEqtBatchTrnDataTable Implements IRadarStockService.GetFoEqtBatchTrn
+            Return ListRows(New DsProEqtFo.FoEqtBatchTrnDataTable)
+        End Function
+
+    End Class
+
+End Namespace

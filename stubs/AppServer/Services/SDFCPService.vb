@@ -1,0 +1,469 @@
+' Stand-in for the application server's SDFCPService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_SDFCP
+
+Namespace Services
+
+    Partial Public Class SDFCPService
+        Implements ISDFCPService
+
+        Public Sub AddAgentMiscCommTrn(ByVal Table As DsProAgyBo._AgentMiscCommTrnDataTable) Implements ISDFCPService.AddAgentMiscCommTrn
+            Save(Table)
+        End Sub
+
+        Public Sub AddAgentPayment(ByVal DTSave As DataTable, ByVal PayDate As Date, ByVal AssetClass As String, ByVal BusinessType As String) Implements ISDFCPService.AddAgentPayment
+            Save(DTSave)
+        End Sub
+
+        Public Sub CalcCapitalInjSalesCharge(ByVal AccountingDate As Date, ByVal FundCode As String, ByVal CurrencyCode As String, ByVal TrAmount As String, ByVal StockCurr As String, ByVal arg5 As Boolean, ByVal SalesChargeRate As String, ByVal SalesCharge As Decimal, ByVal TaxSalesCharged As Decimal) Implements ISDFCPService.CalcCapitalInjSalesCharge
+        End Sub
+
+        Public Function CancelPayment(ByVal PaymentFile As DataTable) As Boolean Implements ISDFCPService.CancelPayment
+            Save(PaymentFile)
+            Return True
+        End Function
+
+        Public Function ChangeAgentProcess(ByVal AgentCode As String, ByVal AgentTo As String) As Boolean Implements ISDFCPService.ChangeAgentProcess
+            Return True
+        End Function
+
+        Public Function ChangeAgentProcessByFund(ByVal dtFund As Global.FendarenServiceRef.RS_SDFTran.dsSDFTran.spGetFundListByPrincipalNTypeDataTable, ByVal AgentTo As String, ByVal EffectiveDate As Date, ByVal TransferAsset As Boolean) As Boolean Implements ISDFCPService.ChangeAgentProcessByFund
+            Save(dtFund)
+            Return True
+        End Function
+
+        Public Function CheckComplianceAgentProduct(ByVal AgentCode As Integer, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
+            Return True
+        End Function
+
+        Public Sub CreateAgentPair(ByVal EffectiveDate As Date, ByVal AgentCommCat As String) Implements ISDFCPService.CreateAgentPair
+        End Sub
+
+        Public Sub DeleteAgentBaseRate(ByVal Code As String, ByVal EffectiveDate As Date, ByVal qCommAssetClass As String, ByVal AccountCAT As String) Implements ISDFCPService.DeleteAgentBaseRate
+            Delete("_AgentBaseRateChartSdf", "qAgentCode", Code, "EffectiveDate", EffectiveDate, "qCommAssetClass", qCommAssetClass, "AccountCAT", AccountCAT)
+        End Sub
+
+        Public Sub DeleteAgentMiscCommTrn(ByVal deleteRowDataTable As DsProAgyBo._AgentMiscCommTrnDataTable) Implements ISDFCPService.DeleteAgentMiscCommTrn
+            Save(deleteRowDataTable)
+        End Sub
+
+        Public Sub DeleteAllByCPCode_CountryID(ByVal CounterPartyCode As String, ByVal CountryID As String) Implements ISDFCPService.DeleteAllByCPCode_CountryID
+            Delete("aaAAACustodianSdf", "qCPCode", CounterPartyCode, "qCountryID", CountryID)
+        End Sub
+
+        Public Sub DeleteCustodianFee(ByVal qCPCode As String, ByVal qFundCode As String, ByVal qCountryID As String) Implements ISDFCPService.DeleteCustodianFee
+            Delete("aaAAACustodianSdf", "qCPCode", qCPCode, "qFundCode", qFundCode, "qCountryID", qCountryID)
+        End Sub
+
+        Public Sub DeleteFundCustodianTagging(ByVal qFundCode As String, ByVal qProductType As String) Implements ISDFCPService.DeleteFundCustodianTagging
+            Delete("aaAAAFundCustodianTaggingSdf", "qFundCode", qFundCode, "qProductType", qProductType)
+        End Sub
+
+        Public Sub DeleteIssueSize(ByVal qStockCode As String, ByVal HistoryDate As Date) Implements ISDFCPService.DeleteIssueSize
+            Delete("aaAAAIssueSizeSdf", "qStockCode", qStockCode, "HistoryDate", HistoryDate)
+        End Sub
+
+        Public Sub DeleteLendingInfo(ByVal Code As String, ByVal qLicenseAgent As String, ByVal LicenseType As String) Implements ISDFCPService.DeleteLendingInfo
+            Delete("_AgentLendingTaggingSdf", "qAgentCode", Code, "qLicenseAgent", qLicenseAgent, "LicenseType", LicenseType)
+        End Sub
+
+        Public Sub DeleteLicenseInfo(ByVal Code As String, ByVal LicenseType As String) Implements ISDFCPService.DeleteLicenseInfo
+            Delete("_AgentLicenseInfoSdf", "qAgentCode", Code, "LicenseType", LicenseType)
+        End Sub
+
+        Public Sub DeleteOthCodeMapinfo(ByVal Code As String, ByVal SourceType As String) Implements ISDFCPService.DeleteOthCodeMapinfo
+            Delete("_AgentOthCodeMapSdf", "qAgentCode", Code, "SourceType", SourceType)
+        End Sub
+
+        Public Function GenerateAgentOverrideHistory(ByVal BizDate As Date, ByVal arg1 As Date, ByVal arg2 As String, ByVal arg3 As Boolean, ByVal arg4 As String, ByVal arg5 As String, ByVal covenantCode As String) As Boolean Implements ISDFCPService.GenerateAgentOverrideHistory
+            Return True
+        End Function
+
+        Public Function GetAgencyClosingDateHstSortDesc() As DsProAgyBo.pvAgencyClosingDateHstSortDescDataTable Implements ISDFCPService.GetAgencyClosingDateHstSortDesc
+            Return Filtered(New DsProAgyBo.pvAgencyClosingDateHstSortDescDataTable)
+        End Function
+
+        Public Function GetAgentAccountCAT(ByVal Code As String, ByVal arg1 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentAccountCAT
+            Return Filtered(New DsProAgyBo._AgentBaseRateChartSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentAccountHist(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentAccountHist
+            Return Filtered(Table("GetAgentAccountHist").Clone())
+        End Function
+
+        Public Function GetAgentAssetClassByAgentView(ByVal Code As String) As DsProAgyBo.spGetAgentAssetClassByAgentDataTable Implements ISDFCPService.GetAgentAssetClassByAgentView
+            Return FilteredFrom("_AgentAssetClassSdf", New DsProAgyBo.spGetAgentAssetClassByAgentDataTable)
+        End Function
+
+        Public Function GetAgentAssetClassDate(ByVal Code As String, ByVal StartDate As Date, ByVal CommAsset As String, ByVal arg3 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentAssetClassDate
+            Return Filtered(New DsProAgyBo._AgentBaseRateChartSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentAssetClassDateBig(ByVal Code As String, ByVal StartDate As Date, ByVal CommAsset As String, ByVal arg3 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentAssetClassDateBig
+            Return Filtered(New DsProAgyBo._AgentBaseRateChartSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentAssetClassDateSmall(ByVal Code As String, ByVal StartDate As Date, ByVal CommAsset As String, ByVal arg3 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentAssetClassDateSmall
+            Return Filtered(New DsProAgyBo._AgentBaseRateChartSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentAttributeByAttributeCode(ByVal MiscCommSourceAttributeCode As String) As DsProAgyBo._AgentAttributeSdfDataTable Implements ISDFCPService.GetAgentAttributeByAttributeCode
+            Return Filtered(New DsProAgyBo._AgentAttributeSdfDataTable)
+        End Function
+
+        Public Function GetAgentAttributeByAttributeCodeNAttribute(ByVal AttributeCode As String, ByVal Attribute As String) As DsProAgyBo._AgentAttributeSdfDataTable Implements ISDFCPService.GetAgentAttributeByAttributeCodeNAttribute
+            Return Filtered(New DsProAgyBo._AgentAttributeSdfDataTable)
+        End Function
+
+        Public Function GetAgentAttributeCodeByAttributeCode(ByVal AttriCode As String) As DsProAgyBo._AgentAttributeCodeSdfDataTable Implements ISDFCPService.GetAgentAttributeCodeByAttributeCode
+            Return Filtered(New DsProAgyBo._AgentAttributeCodeSdfDataTable)
+        End Function
+
+        Public Function GetAgentComCategoryDetails(ByVal AgentCommCat As String, ByVal AgencyCode As String) As DsProAgyBo._AgentComCategorySdfDataTable Implements ISDFCPService.GetAgentComCategoryDetails
+            Return Filtered(New DsProAgyBo._AgentComCategorySdfDataTable, "qAgentComCat", AgentCommCat, "qAgencyCode", AgencyCode)
+        End Function
+
+        Public Function GetAgentCommission(ByVal qEventTrxID As String) As DsProAgyBo._AgentOverrideHistoryDataTable Implements ISDFCPService.GetAgentCommission
+            Return Filtered(New DsProAgyBo._AgentOverrideHistoryDataTable, "qEventTrxID", qEventTrxID)
+        End Function
+
+        Public Function GetAgentData(ByVal Code As String) As DsProAgyBo._AgentSdfDataTable Implements ISDFCPService.GetAgentData
+            Return Filtered(New DsProAgyBo._AgentSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentFundDataByDateGreaterNFund(ByVal qFundCode As String, ByVal EffectiveDate As Date) As DsProAgyBo._AgentFundHstDataTable Implements ISDFCPService.GetAgentFundDataByDateGreaterNFund
+            Return Filtered(New DsProAgyBo._AgentFundHstDataTable, "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetAgentLendingTagging(ByVal Code As String) As DsProAgyBo._AgentLendingTaggingSdfDataTable Implements ISDFCPService.GetAgentLendingTagging
+            Return Filtered(New DsProAgyBo._AgentLendingTaggingSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentLicenseInfo(ByVal Code As String) As DsProAgyBo._AgentLicenseInfoSdfDataTable Implements ISDFCPService.GetAgentLicenseInfo
+            Return Filtered(New DsProAgyBo._AgentLicenseInfoSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentListing(ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentListing
+            Return Filtered(Table("_AgentSdf").Clone())
+        End Function
+
+        Public Function GetAgentMiscCommTrn(ByVal contract As String, ByVal trnDate As Date) As DsProAgyBo._AgentMiscCommTrnDataTable Implements ISDFCPService.GetAgentMiscCommTrn
+            Return Filtered(New DsProAgyBo._AgentMiscCommTrnDataTable, "Contract", contract, "TrnDate", trnDate)
+        End Function
+
+        Public Function GetAgentMiscCommTrnByFilter(ByVal source As String, ByVal startDate As String, ByVal endDate As String) As DataTable Implements ISDFCPService.GetAgentMiscCommTrnByFilter
+            Return Filtered(Table("_AgentMiscCommTrn").Clone())
+        End Function
+
+        Public Function GetAgentNotAccountCAT(ByVal Code As String, ByVal arg1 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentNotAccountCAT
+            Return Filtered(New DsProAgyBo._AgentBaseRateChartSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentOtherCode(ByVal Code As String) As DsProAgyBo._AgentOthCodeMapSdfDataTable Implements ISDFCPService.GetAgentOtherCode
+            Return Filtered(New DsProAgyBo._AgentOthCodeMapSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentOverrideByAgentNPaymentDetails(ByVal AgentCode As String, ByVal PaymentFlag As Integer, ByVal PaymentID As String, ByVal Currency As String, ByVal ExternalFlag As Integer, ByVal CommAssetClass As String, ByVal EvetnID As Boolean, ByVal EventID As String) As DataTable Implements ISDFCPService.GetAgentOverrideByAgentNPaymentDetails
+            Return Filtered(Table("_AgentOverrideHistory").Clone())
+        End Function
+
+        Public Function GetAgentOverrideHist(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentOverrideHist
+            Return Filtered(Table("_AgentOverrideHistory").Clone())
+        End Function
+
+        Public Function GetAgentPaymentTran(ByVal AgentCode As String, ByVal PayDate As Date) As DsProAgyBo._AgentPaymentTrnDataTable Implements ISDFCPService.GetAgentPaymentTran
+            Return Filtered(New DsProAgyBo._AgentPaymentTrnDataTable, "qAgentCode", AgentCode)
+        End Function
+
+        Public Function GetAgentPaymentTranView(ByVal EAgentCode As String, ByVal EPaymentDate As Date) As DsProAgyBo.pvGetAgentPaymentTrnDataDataTable Implements ISDFCPService.GetAgentPaymentTranView
+            Return FilteredFrom("_AgentPaymentTrn", New DsProAgyBo.pvGetAgentPaymentTrnDataDataTable)
+        End Function
+
+        Public Function GetAgentProductByAgent(ByVal Code As String) As DsProAgyBo._AgentAssetClassSdfDataTable Implements ISDFCPService.GetAgentProductByAgent
+            Return Filtered(New DsProAgyBo._AgentAssetClassSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentTrailereHst
+            Return Filtered(Table("GetAgentTrailereHst").Clone())
+        End Function
+
+        Public Function GetAgentTransaction(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentTransaction
+            Return Filtered(Table("GetAgentTransaction").Clone())
+        End Function
+
+        Public Function GetAgentTransactionDetails(ByVal qEventTrxID As String) As DsProAgyBo.sp_GetAgentListing_TranDetailsDataTable Implements ISDFCPService.GetAgentTransactionDetails
+            Return Filtered(New DsProAgyBo.sp_GetAgentListing_TranDetailsDataTable, "qEventTrxID", qEventTrxID)
+        End Function
+
+        Public Function GetAgentTransactionDetailsTrailer(ByVal qEventTrxID As String) As DsProAgyBo.sp_GetAgentListing_TranDetails_TrailerDataTable Implements ISDFCPService.GetAgentTransactionDetailsTrailer
+            Return Filtered(New DsProAgyBo.sp_GetAgentListing_TranDetails_TrailerDataTable, "qEventTrxID", qEventTrxID)
+        End Function
+
+        Public Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentWrapFee
+            Return Filtered(Table("GetAgentWrapFee").Clone())
+        End Function
+
+        Public Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetAllProcessSequecebyRootScript
+            Return Filtered(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetChargeCodeDetails(ByVal Code As String) As DsProAgyBo._AgentChargeCodeSdfDataTable Implements ISDFCPService.GetChargeCodeDetails
+            Return Filtered(New DsProAgyBo._AgentChargeCodeSdfDataTable, "qAgentCode", Code)
+        End Function
+
+        Public Function GetCommChartByAgentComCatNProduct(ByVal AgentComCat As String, ByVal EffectiveDate As Date, ByVal CommAssetClass As String) As DsProAgyBo._AgentCommChartSdfDataTable Implements ISDFCPService.GetCommChartByAgentComCatNProduct
+            Return Filtered(New DsProAgyBo._AgentCommChartSdfDataTable, "qAgentComCat", AgentComCat, "EffectiveDate", EffectiveDate, "qCommAssetClass", CommAssetClass)
+        End Function
+
+        Public Function GetCommChartByPrimaryKey(ByVal AgentComCat As String, ByVal EffectiveDate As Date, ByVal Rank As String, ByVal CommAssetClass As String) As DsProAgyBo._AgentCommChartSdfDataTable Implements ISDFCPService.GetCommChartByPrimaryKey
+            Return Filtered(New DsProAgyBo._AgentCommChartSdfDataTable, "qAgentComCat", AgentComCat, "EffectiveDate", EffectiveDate, "Rank", Rank, "qCommAssetClass", CommAssetClass)
+        End Function
+
+        Public Function GetCounterPartyBy2Type(ByVal arg0 As Short, ByVal arg1 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyBy2Type
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+        End Function
+
+        Public Function GetCounterPartyByCPCode(ByVal CPCode As String) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCPCode
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "qCPCode", CPCode)
+        End Function
+
+        Public Function GetCounterPartyByCTM() As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+        End Function
+
+        Public Function GetCounterPartyByCTM_Cycle_HistoryDate(ByVal LocalForeign As Integer, ByVal DtTradeDate As Date) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM_Cycle_HistoryDate
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+        End Function
+
+        Public Function GetCounterPartyByCTM_Cycle_TradeDate(ByVal LocalForeign As Integer, ByVal DtTradeDate As Date) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM_Cycle_TradeDate
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+        End Function
+
+        Public Function GetCounterPartyByPHM() As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByPHM
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+        End Function
+
+        Public Function GetCounterPartyByType(ByVal Broker As Integer) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByType
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "qCPCode", Broker)
+        End Function
+
+        Public Function GetCounterPartyforLookUp(ByVal CPCode As String, ByVal Top As String) As dsSDFCP.paaAAACounterPartySdfLookUpDataTable Implements ISDFCPService.GetCounterPartyforLookUp
+            Return FilteredFrom("aaAAACounterPartySdf", New dsSDFCP.paaAAACounterPartySdfLookUpDataTable, "qCPCode", CPCode)
+        End Function
+
+        Public Function GetCustodian() As dsSDFCP.paaAAACustodianSdfCountry_SelectDataTable Implements ISDFCPService.GetCustodian
+            Return FilteredFrom("aaAAACustodianSdf", New dsSDFCP.paaAAACustodianSdfCountry_SelectDataTable)
+        End Function
+
+        Public Function GetCustodianFee(ByVal FundCode As String, ByVal arg1 As String, ByVal Custodian As String, ByVal ExchgCode As String, ByVal GetTrnCode As String) As Decimal Implements ISDFCPService.GetCustodianFee
+            Return 0
+        End Function
+
+        Public Function GetCustodianFeeByCP_FC_CID(ByVal CPCode As String, ByVal FundCode As String, ByVal Country As String) As dsSDFCP.aaAAACustodianSdfDataTable Implements ISDFCPService.GetCustodianFeeByCP_FC_CID
+            Return Filtered(New dsSDFCP.aaAAACustodianSdfDataTable, "qCPCode", CPCode, "qFundCode", FundCode, "qCountryID", Country)
+        End Function
+
+        Public Function GetDataByAgentCommNStartEndDate(ByVal AgentCom As String, ByVal StartDate As Date, ByVal EndDate As Date) As DsProAgyBo._AgentCampaignSdfDataTable Implements ISDFCPService.GetDataByAgentCommNStartEndDate
+            Return Filtered(New DsProAgyBo._AgentCampaignSdfDataTable, "qAgentComCat", AgentCom, "StartDate", StartDate, "EndDate", EndDate)
+        End Function
+
+        Public Function GetDataByCampaignCode(ByVal CampaignCode As String) As DsProAgyBo._AgentCampaignSdfDataTable Implements ISDFCPService.GetDataByCampaignCode
+            Return Filtered(New DsProAgyBo._AgentCampaignSdfDataTable, "qCampaignCode", CampaignCode)
+        End Function
+
+        Public Function GetFundCustodianTaggingbyFundProd(ByVal FundCode As String, ByVal ProductType As String) As dsSDFCP.aaAAAFundCustodianTaggingCalsavoDataTable Implements ISDFCPService.GetFundCustodianTaggingbyFundProd
+            Return Filtered(New dsSDFCP.aaAAAFundCustodianTaggingCalsavoDataTable, "qFundCode", FundCode, "qProductType", ProductType)
+        End Function
+
+        Public Function GetIssuerByIssuerCode(ByVal IssuerCode As String) As dsSDFCP.aaAAAIssuerSdfDataTable Implements ISDFCPService.GetIssuerByIssuerCode
+            Return Filtered(New dsSDFCP.aaAAAIssuerSdfDataTable, "qIssuerCode", IssuerCode)
+        End Function
+
+        Public Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetLodgement
+            Return Filtered(Table("GetLodgement").Clone())
+        End Function
+
+        Public Function GetMasterAgentHst(ByVal HistoryDate As Date, ByVal AgentCode As String, ByVal SubAgentCode As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterHstDataTable Implements ISDFCPService.GetMasterAgentHst
+            Return Filtered(New DsProAgyBo._AgentMasterHstDataTable, "HistoryDate", HistoryDate, "qAgentCode", AgentCode, "qSubAgentCode", SubAgentCode, "qCommAssetClass", CommAssetClass, "FundCommCat", FundCommCat)
+        End Function
+
+        Public Function GetMasterAgentHstView(ByVal EffectiveDate As Date, ByVal AgentCode As String, ByVal AgentCommCat As String) As DsProAgyBo.pGetAgentMasterHstViewDataTable Implements ISDFCPService.GetMasterAgentHstView
+            Return FilteredFrom("_AgentMasterHst", New DsProAgyBo.pGetAgentMasterHstViewDataTable, "qAgentCode", AgentCode, "qAgentComCat", AgentCommCat)
+        End Function
+
+        Public Function GetMasterAgentSpecialByBaseAgent(ByVal BaseAgent As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterSpecialSdfDataTable Implements ISDFCPService.GetMasterAgentSpecialByBaseAgent
+            Return Filtered(New DsProAgyBo._AgentMasterSpecialSdfDataTable, "qCommAssetClass", CommAssetClass, "FundCommCat", FundCommCat)
+        End Function
+
+        Public Function GetMasterAgentSpecialByPrimaryKey(ByVal BaseAgent As String, ByVal EntitledAgent As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterSpecialSdfDataTable Implements ISDFCPService.GetMasterAgentSpecialByPrimaryKey
+            Return Filtered(New DsProAgyBo._AgentMasterSpecialSdfDataTable, "qCommAssetClass", CommAssetClass, "FundCommCat", FundCommCat)
+        End Function
+
+        Public Function GetNonSelectedScriptByRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetNonSelectedScriptByRootScript
+            Return Filtered(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetPaymentFileView(ByVal BatchID As String) As DsProAgyBo.sp_GetPaymentFileViewDataTable Implements ISDFCPService.GetPaymentFileView
+            Return Filtered(New DsProAgyBo.sp_GetPaymentFileViewDataTable, "BatchID", BatchID)
+        End Function
+
+        Public Function GetPaymentView(ByVal rgMode As Integer, ByVal CPCode As String, ByVal ProductID As String, ByVal deStartDate As Date, ByVal deEndDate As Date) As DsProAgyBo.sp_GetPaymentViewDataTable Implements ISDFCPService.GetPaymentView
+            Return Filtered(New DsProAgyBo.sp_GetPaymentViewDataTable, "qCPCode", CPCode)
+        End Function
+
+        Public Function GetProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetProcessSequecebyRootScript
+            Return Filtered(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetSelectedIssueSize(ByVal StockCode As String, ByVal StartDate As Date, ByVal EndDate As Date) As dsSDFCP.aaAAAIssueSizeSdfDataTable Implements ISDFCPService.GetSelectedIssueSize
+            Return FilteredBetween(New dsSDFCP.aaAAAIssueSizeSdfDataTable, "HistoryDate", StartDate, EndDate, "qStockCode", StockCode)
+        End Function
+
+        Public Function GetTotalAgentOutstandingPayment(ByVal arg0 As Date, ByVal AgentCode As String, ByVal ComAssetClass As String, ByVal BusinessType As String) As DataTable Implements ISDFCPService.GetTotalAgentOutstandingPayment
+            Return Filtered(Table("GetTotalAgentOutstandingPayment").Clone())
+        End Function
+
+        Public Function GetTrailerCommByDateAgentCommRankNCurr(ByVal EffectiveDate As Date, ByVal AgentCom As String, ByVal Rank As Integer, ByVal Currency As String) As DsProAgyBo._AgentTrailerCommSdfDataTable Implements ISDFCPService.GetTrailerCommByDateAgentCommRankNCurr
+            Return Filtered(New DsProAgyBo._AgentTrailerCommSdfDataTable, "EffectiveDate", EffectiveDate, "qAgentComCat", AgentCom, "Rank", Rank)
+        End Function
+
+        Public Function GetUTFFundHouseByCPCode(ByVal CPCode As String) As dsSDFCP.aaUTFFundHouseSdfDataTable Implements ISDFCPService.GetUTFFundHouseByCPCode
+            Return Filtered(New dsSDFCP.aaUTFFundHouseSdfDataTable, "qCPCode", CPCode)
+        End Function
+
+        Public Function GetUTFTrailerCommByDateAgentCommNUTFComm(ByVal EffectiveDate As Date, ByVal AgentCommCat As String, ByVal UTFCommCat As String) As DsProAgyBo._AgentUTFTrailerCommSdfDataTable Implements ISDFCPService.GetUTFTrailerCommByDateAgentCommNUTFComm
+            Return Filtered(New DsProAgyBo._AgentUTFTrailerCommSdfDataTable, "qAgentComCat", AgentCommCat)
+        End Function
+
+        Public Sub ImportAgentMiscCommTrn(ByVal BtnBrowse As String, ByVal SourceCombox As String) Implements ISDFCPService.ImportAgentMiscCommTrn
+        End Sub
+
+        Public Sub RevAgentPayment(ByVal dt As DataTable, ByVal RevDate As Date) Implements ISDFCPService.RevAgentPayment
+            Save(dt)
+        End Sub
+
+        Public Function SettlePayment(ByVal PaymentFile As DataTable) As Boolean Implements ISDFCPService.SettlePayment
+            Save(PaymentFile)
+            Return True
+        End Function
+
+        Public Sub UpdateaaAAAIssueSizeSdf(ByVal DTIssueSize As dsSDFCP.aaAAAIssueSizeSdfDataTable) Implements ISDFCPService.UpdateaaAAAIssueSizeSdf
+            Save(DTIssueSize)
+        End Sub
+
+        Public Sub UpdateAgent(ByVal DTDataAgent As DsProAgyBo._AgentSdfDataTable) Implements ISDFCPService.UpdateAgent
+            Save(DTDataAgent)
+        End Sub
+
+        Public Sub UpdateAgentAttributeSdf(ByVal l_AgdDT As DsProAgyBo._AgentAttributeSdfDataTable) Implements ISDFCPService.UpdateAgentAttributeSdf
+            Save(l_AgdDT)
+        End Sub
+
+        Public Sub UpdateAgentBaseRate(ByVal DTBaseRateCheck As DsProAgyBo._AgentBaseRateChartSdfDataTable) Implements ISDFCPService.UpdateAgentBaseRate
+            Save(DTBaseRateCheck)
+        End Sub
+
+        Public Sub UpdateAgentCampaign(ByVal ValidateAgentCampaignSdfDT As DsProAgyBo._AgentCampaignSdfDataTable) Implements ISDFCPService.UpdateAgentCampaign
+            Save(ValidateAgentCampaignSdfDT)
+        End Sub
+
+        Public Sub UpdateAgentChargeCodeCalsavo(ByVal dt As DsProAgyBo._AgentChargeCodeCalsavoDataTable) Implements ISDFCPService.UpdateAgentChargeCodeCalsavo
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateAgentChargeCodeSdf(ByVal ChargeCode As DsProAgyBo._AgentChargeCodeSdfDataTable) Implements ISDFCPService.UpdateAgentChargeCodeSdf
+            Save(ChargeCode)
+        End Sub
+
+        Public Sub UpdateAgentComCategory(ByVal AgentComCategorySDF As DsProAgyBo._AgentComCategorySdfDataTable) Implements ISDFCPService.UpdateAgentComCategory
+            Save(AgentComCategorySDF)
+        End Sub
+
+        Public Sub UpdateAgentCommChart(ByVal DTCC As DsProAgyBo._AgentCommChartSdfDataTable) Implements ISDFCPService.UpdateAgentCommChart
+            Save(DTCC)
+        End Sub
+
+        Public Sub UpdateAgentLendingTagging(ByVal DTLending As DsProAgyBo._AgentLendingTaggingSdfDataTable) Implements ISDFCPService.UpdateAgentLendingTagging
+            Save(DTLending)
+        End Sub
+
+        Public Sub UpdateAgentLicenseInfo(ByVal DTLicense As DsProAgyBo._AgentLicenseInfoSdfDataTable) Implements ISDFCPService.UpdateAgentLicenseInfo
+            Save(DTLicense)
+        End Sub
+
+        Public Sub UpdateAgentMiscCommTrn(ByVal changes As DataTable) Implements ISDFCPService.UpdateAgentMiscCommTrn
+            Save(changes)
+        End Sub
+
+        Public Sub UpdateAgentOtherCode(ByVal DTOtherCode As DsProAgyBo._AgentOthCodeMapSdfDataTable) Implements ISDFCPService.UpdateAgentOtherCode
+            Save(DTOtherCode)
+        End Sub
+
+        Public Sub UpdateAgentOvrHistory(ByVal dsAgentSaleComm As DsProAgyBo._AgentOverrideHistoryDataTable) Implements ISDFCPService.UpdateAgentOvrHistory
+            Save(dsAgentSaleComm)
+        End Sub
+
+        Public Sub UpdateAgentPmtReference(ByVal dt As DataTable) Implements ISDFCPService.UpdateAgentPmtReference
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateAgentProduct(ByVal DTDataAgentProduct As DsProAgyBo._AgentAssetClassSdfDataTable) Implements ISDFCPService.UpdateAgentProduct
+            Save(DTDataAgentProduct)
+        End Sub
+
+        Public Sub UpdateAgentTrailerComm(ByVal TrailerCommList As DsProAgyBo._AgentTrailerCommSdfDataTable) Implements ISDFCPService.UpdateAgentTrailerComm
+            Save(TrailerCommList)
+        End Sub
+
+        Public Sub UpdateAgentUTFTrailerComm(ByVal dt As DsProAgyBo._AgentUTFTrailerCommSdfDataTable) Implements ISDFCPService.UpdateAgentUTFTrailerComm
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateCounterParty(ByVal AAACounterParty As dsSDFCP.aaAAACounterPartySdfDataTable) Implements ISDFCPService.UpdateCounterParty
+            Save(AAACounterParty)
+        End Sub
+
+        Public Sub UpdateCustodian(ByVal DT As dsSDFCP.aaAAACustodianSdfDataTable) Implements ISDFCPService.UpdateCustodian
+            Save(DT)
+        End Sub
+
+        Public Sub UpdateFundCustodianTagging(ByVal dt As dsSDFCP.aaAAAFundCustodianTaggingSdfDataTable) Implements ISDFCPService.UpdateFundCustodianTagging
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateIssuer(ByVal DT As dsSDFCP.aaAAAIssuerSdfDataTable) Implements ISDFCPService.UpdateIssuer
+            Save(DT)
+        End Sub
+
+        Public Sub UpdateMasterAgentHst(ByVal ActualTable As DsProAgyBo._AgentMasterHstDataTable) Implements ISDFCPService.UpdateMasterAgentHst
+            Save(ActualTable)
+        End Sub
+
+        Public Sub UpdateMasterAgentSpecialSdf(ByVal DT As DsProAgyBo._AgentMasterSpecialSdfDataTable) Implements ISDFCPService.UpdateMasterAgentSpecialSdf
+            Save(DT)
+        End Sub
+
+        Public Function UpdateProcessSequenceSdf(ByVal DTS As DsProAgyBo._AgencyProcessSequenceSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements ISDFCPService.UpdateProcessSequenceSdf
+            Save(DTS)
+            Return True
+        End Function
+
+        Public Sub UpdateSettlementPayment(ByVal PaymentFile As DataTable) Implements ISDFCPService.UpdateSettlementPayment
+            Save(PaymentFile)
+        End Sub
+
+        Public Sub UpdateUTFFundHouse(ByVal dt3Fundhouse As dsSDFCP.aaUTFFundHouseSdfDataTable) Implements ISDFCPService.UpdateUTFFundHouse
+            Save(dt3Fundhouse)
+        End Sub
+
+        Public Function UploadAgentPaymentFileBatch(ByVal BatchID As String, ByVal PaymentUpload As DataTable) As Boolean Implements ISDFCPService.UploadAgentPaymentFileBatch
+            Save(PaymentUpload)
+            Return True
+        End Function
+
+        Public Function GetCounterParty() As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterParty
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+        End Function
+
+    End Class
+
+End Namespace

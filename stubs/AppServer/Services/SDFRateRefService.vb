@@ -1,0 +1,119 @@
+' Stand-in for the application server's SDFRateRefService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_SDFRateRef
+
+Namespace Services
+
+    Partial Public Class SDFRateRefService
+        Implements ISDFRateRefService
+
+        Public Sub DeleteBenchmarkRate(ByVal qBenchmarkCode As String, ByVal qDate As Date) Implements ISDFRateRefService.DeleteBenchmarkRate
+            Delete("aaAAARateBenchmarkSdf", "qBenchmarkCode", qBenchmarkCode, "qDate", qDate)
+        End Sub
+
+        Public Sub DeleteCurrencyPairSdf(ByVal qCurrencyPair As String) Implements ISDFRateRefService.DeleteCurrencyPairSdf
+            Delete("aaAAACurrencyPairSdf", "qCurrencyPair", qCurrencyPair)
+        End Sub
+
+        Public Sub DeleteSpIndex(ByVal Index As String) Implements ISDFRateRefService.DeleteSpIndex
+            Delete("BoAAASpecialIndexSdf", "qIndexBenchmark", Index)
+        End Sub
+
+        Public Sub DownloadEqtPriceFromFendarenApi(ByVal StartDate As Date, ByVal item As String) Implements ISDFRateRefService.DownloadEqtPriceFromFendarenApi
+        End Sub
+
+        Public Sub GenSpeicalIndexByBatch(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable) Implements ISDFRateRefService.GenSpeicalIndexByBatch
+            Save(DT)
+        End Sub
+
+        Public Function GetBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String) As dsSDFRateRef.aaAAARateBenchmarkSdfDataTable Implements ISDFRateRefService.GetBenchMarkRate
+            Return Filtered(New dsSDFRateRef.aaAAARateBenchmarkSdfDataTable, "qDate", DateValue, "qBenchmarkCode", RateCode)
+        End Function
+
+        Public Function GetClosePrice(ByVal StockCode As String) As Decimal Implements ISDFRateRefService.GetClosePrice
+            Dim prices As DataRow() = Filtered(New dsSDFRateRef.aaAAAPriceSdfDataTable, "qStockCode", StockCode).Select("Price IS NOT NULL", "PriceDate DESC")
+            Return If(prices.Length = 0, 0D, CDec(prices(0)("Price")))
+        End Function
+
+        Public Function GetCurrencyByDateCommPrice(ByVal CurrencyDate As Date, ByVal CommodityID As String, ByVal PriceCurrID As String, ByVal FXSource As Integer) As dsSDFRateRef.aaAAACurrencyRateSdfDataTable Implements ISDFRateRefService.GetCurrencyByDateCommPrice
+            Return Filtered(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, "CurrencyDate", CurrencyDate, "qPriceCurrID", PriceCurrID, "FXSource", FXSource)
+        End Function
+
+        Public Function GetCurrencyPairDetails(ByVal CcyPair As String) As dsSDFRateRef.aaAAACurrencyPairSdfDataTable Implements ISDFRateRefService.GetCurrencyPairDetails
+            Return Filtered(New dsSDFRateRef.aaAAACurrencyPairSdfDataTable, "qCurrencyPair", CcyPair)
+        End Function
+
+        Public Function GetExchgRateByFundStock(ByVal AccountingDate As Date, ByVal FundCode As String, ByVal CurrencyCode As String, ByVal arg3 As Integer) As dsSDFRateRef.aaAAACurrencyRateSdfDataTable Implements ISDFRateRefService.GetExchgRateByFundStock
+            Return Filtered(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetIndexSDF() As dsSDFRateRef.BoAAAIndexSdfDataTable Implements ISDFRateRefService.GetIndexSDF
+            Return Filtered(New dsSDFRateRef.BoAAAIndexSdfDataTable)
+        End Function
+
+        Public Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal arg2 As Integer) As Double Implements ISDFRateRefService.GetLastAvailableExchgRateByCurrPriceSource
+            Return 0
+        End Function
+
+        Public Function GetLastUploadIndexDate(ByVal arg0 As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable Implements ISDFRateRefService.GetLastUploadIndexDate
+            Return Filtered(New dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable)
+        End Function
+
+        Public Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal arg4 As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable Implements ISDFRateRefService.GetPivotIndexData
+            Return Filtered(New dsSDFRateRef.spGetPivotBenchmarkDataDataTable)
+        End Function
+
+        Public Function GetPriceByDate(ByVal StartDate As Date) As dsSDFRateRef.aaAAAPriceSdfDataTable Implements ISDFRateRefService.GetPriceByDate
+            Return Filtered(New dsSDFRateRef.aaAAAPriceSdfDataTable, "PriceDate", StartDate)
+        End Function
+
+        Public Function GetPriceByStockDateRange(ByVal GetStockcode As String, ByVal StartDate As Date, ByVal EndDate As Date) As dsSDFRateRef.aaAAAPriceSdfDataTable Implements ISDFRateRefService.GetPriceByStockDateRange
+            Return FilteredBetween(New dsSDFRateRef.aaAAAPriceSdfDataTable, "PriceDate", StartDate, EndDate, "qStockCode", GetStockcode)
+        End Function
+
+        Public Function GetPriceChartDataByStockDateRange(ByVal StockCode As String, ByVal arg1 As Integer, ByVal StartDate As Date, ByVal AsAtDate As Date) As dsSDFRateRef.aaAAAPriceSdfDataTable Implements ISDFRateRefService.GetPriceChartDataByStockDateRange
+            Return Filtered(New dsSDFRateRef.aaAAAPriceSdfDataTable, "qStockCode", StockCode)
+        End Function
+
+        Public Function GetPriceCloseByDateCodeSource(ByVal PriceDate As Date, ByVal StockCode As String, ByVal Source As String) As dsSDFRateRef.aaAAAPriceSdfDataTable Implements ISDFRateRefService.GetPriceCloseByDateCodeSource
+            Return Filtered(New dsSDFRateRef.aaAAAPriceSdfDataTable, "PriceDate", PriceDate, "qStockCode", StockCode, "Source", Source)
+        End Function
+
+        Public Function GetSelectedBenchmarkRate(ByVal BenchmarkCode As String, ByVal StartDate As Date, ByVal EndDate As Date) As dsSDFRateRef.aaAAARateBenchmarkSdfDataTable Implements ISDFRateRefService.GetSelectedBenchmarkRate
+            Return FilteredBetween(New dsSDFRateRef.aaAAARateBenchmarkSdfDataTable, "qDate", StartDate, EndDate, "qBenchmarkCode", BenchmarkCode)
+        End Function
+
+        Public Function GetSpecialIndexSdf() As dsSDFRateRef.BoAAASpecialIndexSdfDataTable Implements ISDFRateRefService.GetSpecialIndexSdf
+            Return Filtered(New dsSDFRateRef.BoAAASpecialIndexSdfDataTable)
+        End Function
+
+        Public Sub UpdateaaAAARateBenchmarkSdf(ByVal DTBenchmarkRate As dsSDFRateRef.aaAAARateBenchmarkSdfDataTable) Implements ISDFRateRefService.UpdateaaAAARateBenchmarkSdf
+            Save(DTBenchmarkRate)
+        End Sub
+
+        Public Sub UpdateBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String, ByVal DtRate As dsSDFRateRef.paaAAAFloatIndexRateSDFSelectDataTable) Implements ISDFRateRefService.UpdateBenchMarkRate
+            Save(DtRate)
+        End Sub
+
+        Public Sub UpdateCurrencyPairSdf(ByVal DTCcyPair As dsSDFRateRef.aaAAACurrencyPairSdfDataTable) Implements ISDFRateRefService.UpdateCurrencyPairSdf
+            Save(DTCcyPair)
+        End Sub
+
+        Public Sub UpdateCurrencyRateSdf(ByVal DT As dsSDFRateRef.aaAAACurrencyRateSdfDataTable) Implements ISDFRateRefService.UpdateCurrencyRateSdf
+            Save(DT)
+        End Sub
+
+        Public Sub UpdateIndicesOrRate(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable, ByVal arg1 As String) Implements ISDFRateRefService.UpdateIndicesOrRate
+            Save(DT)
+        End Sub
+
+        Public Sub UpdatePriceSDF(ByVal DTPrice As dsSDFRateRef.aaAAAPriceSdfDataTable) Implements ISDFRateRefService.UpdatePriceSDF
+            Save(DTPrice)
+        End Sub
+
+        Public Sub UpdateSpecialIndexSdf(ByVal DT As dsSDFRateRef.BoAAASpecialIndexSdfDataTable) Implements ISDFRateRefService.UpdateSpecialIndexSdf
+            Save(DT)
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,208 @@
+' Stand-in for the application server's SDFSODEODService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_SDFSODEOD
+
+Namespace Services
+
+    Partial Public Class SDFSODEODService
+        Implements ISDFSODEODService
+
+        Public Function CalcNPostMarginInterestByDateRange(ByVal Startdate As Date, ByVal Enddate As Date, ByVal FundGrpCode As String, ByVal StockCycle As Integer, ByRef Err As String) As Boolean Implements ISDFSODEODService.CalcNPostMarginInterestByDateRange
+            Err = ""
+            Return True
+        End Function
+
+        Public Function CheckEODFlag(ByVal Cycle As Integer, ByRef ErrDesc As String) As Boolean Implements ISDFSODEODService.CheckEODFlag
+            ErrDesc = ""
+            Return True
+        End Function
+
+        Public Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal arg2 As String) As DsProGenUp.sp_BoNAVCheckDataTable Implements ISDFSODEODService.CheckNAV
+            Return Filtered(New DsProGenUp.sp_BoNAVCheckDataTable)
+        End Function
+
+        Public Function CheckPendingSettlement(ByVal PayDate As Date, ByVal g_CurrentCompanyID As String) As DsProGenBo.sp_CheckPendingSettlementDataTable Implements ISDFSODEODService.CheckPendingSettlement
+            Return Filtered(New DsProGenBo.sp_CheckPendingSettlementDataTable, "PayDate", PayDate, "qCompanyID", g_CurrentCompanyID)
+        End Function
+
+        Public Function CheckTranMV(ByVal DateEditValDate As Date) As DsProRskMo.sp_GetTranMVCheckDataTable Implements ISDFSODEODService.CheckTranMV
+            Return Filtered(New DsProRskMo.sp_GetTranMVCheckDataTable)
+        End Function
+
+        Public Function CycleSODCheck(ByVal Cycle As Integer, ByVal IsEOD As Boolean, ByRef ErrMsg As String) As Boolean Implements ISDFSODEODService.CycleSODCheck
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function GetAdHocSODEODListByProcessID(ByVal ProcessTypeID As String) As dsSDFSODEOD.pBoAAASODEODAdHocSdfDataTable Implements ISDFSODEODService.GetAdHocSODEODListByProcessID
+            Return Filtered(New dsSDFSODEOD.pBoAAASODEODAdHocSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetAllPriceUploadList(ByVal Cycle As Integer) As DataTable Implements ISDFSODEODService.GetAllPriceUploadList
+            Return Filtered(Table("aaAAAPriceUploadSdf").Clone())
+        End Function
+
+        Public Function GetAllScriptList() As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetAllScriptList
+            Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable)
+        End Function
+
+        Public Function GetCheckHolding(ByVal LstValDate As Date, ByVal ValDate As Date, ByVal FundCode As String) As DsProGenBo.sp_BoHoldingCheckDataTable Implements ISDFSODEODService.GetCheckHolding
+            Return Filtered(New DsProGenBo.sp_BoHoldingCheckDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetCorpEvtcheck(ByVal DateEditValDate As Date) As DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable Implements ISDFSODEODService.GetCorpEvtcheck
+            Return Filtered(New DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable)
+        End Function
+
+        Public Function GetCurrentSeqRootScriptIDByCycle(ByVal Cycle As Integer) As String Implements ISDFSODEODService.GetCurrentSeqRootScriptIDByCycle
+            Return "SOD"
+        End Function
+
+        Public Sub GetCycleInfoByCycleRootScriptID(ByVal Cycle As Integer, ByVal RootScriptID As String, ByRef BusinessDate As Date, ByRef CurSeq As Integer, ByRef Seq As Integer, ByRef Total As Integer, ByRef Description As String, ByRef EODFlag As Boolean) Implements ISDFSODEODService.GetCycleInfoByCycleRootScriptID
+            BusinessDate = Calendar.BizDate(Cycle, 0)
+            Description = Desc("Description", "_aaAAACycleSdf", "qCycle", Cycle)
+            EODFlag = Desc("EODLock", "_aaAAACycleSdf", "qCycle", Cycle) = "1"
+            Total = Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable).Count
+        End Sub
+
+        Public Function GetCycleScriptListByCycleRootScriptID(ByVal Cycle As Integer, ByVal SODEOD As String) As dsSDFSODEOD.sp_GetCycleScriptListByCycleRootScriptIDDataTable Implements ISDFSODEODService.GetCycleScriptListByCycleRootScriptID
+            Return FilteredFrom("BoAAASODEODSdf", New dsSDFSODEOD.sp_GetCycleScriptListByCycleRootScriptIDDataTable, "qCycle", Cycle)
+        End Function
+
+        Public Function GetIncompleteValList(ByVal FundCode As String, ByVal ValDate As Date, ByVal Cycle As Integer) As DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable Implements ISDFSODEODService.GetIncompleteValList
+            Return Filtered(New DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable, "qFundCode", FundCode, "qCycle", Cycle)
+        End Function
+
+        Public Sub GetMaxCycleSeq(ByRef Cycle1Count As Integer, ByRef Cycle2Count As Integer) Implements ISDFSODEODService.GetMaxCycleSeq
+            Cycle1Count = Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable).Count
+            Cycle2Count = Cycle1Count
+        End Sub
+
+        Public Function GetPriceUploadByPks(ByVal FunctionName As String, ByVal Path As String, ByVal Cycle As Integer, ByVal Process As Integer) As dsSDFSODEOD.aaAAAPriceUploadSdfDataTable Implements ISDFSODEODService.GetPriceUploadByPks
+            Return Filtered(New dsSDFSODEOD.aaAAAPriceUploadSdfDataTable, "qFunctionName", FunctionName, "Path", Path, "qCycle", Cycle, "Process", Process)
+        End Function
+
+        Public Function GetScriptByCycleNRootID(ByVal Cycle As Integer, ByVal EOD As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetScriptByCycleNRootID
+            Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable, "qCycle", Cycle)
+        End Function
+
+        Public Function GetScriptByRootID(ByVal arg0 As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetScriptByRootID
+            Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable)
+        End Function
+
+        Public Function GetSODEODProcessTypeDesc(ByVal ProcessTypeID As String) As dsSDFSODEOD.BoAAASODEODProcessTypeSdfDataTable Implements ISDFSODEODService.GetSODEODProcessTypeDesc
+            Return Filtered(New dsSDFSODEOD.BoAAASODEODProcessTypeSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetValuationCheck(ByVal DateEditValDate As Date, ByVal arg1 As String, ByVal Cycle As String) As DsProGenUp.sp_BoValuationCheckDataTable Implements ISDFSODEODService.GetValuationCheck
+            Return Filtered(New DsProGenUp.sp_BoValuationCheckDataTable, "qCycle", Cycle)
+        End Function
+
+        Public Function ImportCcyRatesUOBKH(ByVal CheckMode As Integer, ByVal FilePath As String, ByVal UserMode As Integer, ByRef Msg As String, ByRef Err As String, ByVal Startdate As Date) As Boolean Implements ISDFSODEODService.ImportCcyRatesUOBKH
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportMIDENOBlackOutVeto(ByVal CheckMode As Integer, ByVal FilePath As String, ByVal UserMode As Integer, ByRef ErrNo As String, ByRef ErrMsg As String, ByVal ValueDate As Date) As Boolean Implements ISDFSODEODService.ImportMIDENOBlackOutVeto
+            ErrNo = ""
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function ImportNorrotorNAVIntoPriceSdf(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportNorrotorNAVIntoPriceSdf
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportShariahReclassTrn(ByVal SCIndex As String, ByVal UpdAAASec As Boolean, ByRef MsgDesc As String, ByRef MsgCode As String) As Boolean Implements ISDFSODEODService.ImportShariahReclassTrn
+            MsgDesc = ""
+            MsgCode = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpBRAVODEXDeutFundFigure(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpBRAVODEXDeutFundFigure
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpBRAVODEXDeutNAV(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpBRAVODEXDeutNAV
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpBRAVODEXDeutPVR(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpBRAVODEXDeutPVR
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpNorrotorCIMB(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpNorrotorCIMB
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpNorrotorDeut(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpNorrotorDeut
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpNorrotorSCB(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpNorrotorSCB
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpNorrotorSCBERate(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpNorrotorSCBERate
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportTmpNorrotorSCBNAV(ByVal Startdate As Date, ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportTmpNorrotorSCBNAV
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function ImportUOBMStarFiles(ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.ImportUOBMStarFiles
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+        Public Function PriceReUploadSvc(ByVal FuncName As String, ByVal FilePath As String, ByVal ValueDate As Date, ByRef ErrCode As String, ByRef ErrMsg As String) As Boolean Implements ISDFSODEODService.PriceReUploadSvc
+            ErrCode = ""
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function SaveSODEODAdHocSdf(ByVal DTS As dsSDFSODEOD.pBoAAASODEODAdHocSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements ISDFSODEODService.SaveSODEODAdHocSdf
+            Save(DTS)
+            Return True
+        End Function
+
+        Public Sub UpdatePriceUploadSdf(ByVal DTPriceUpload As dsSDFSODEOD.aaAAAPriceUploadSdfDataTable) Implements ISDFSODEODService.UpdatePriceUploadSdf
+            Save(DTPriceUpload)
+        End Sub
+
+        Public Sub UpdateSequencesSdf(ByVal Old As dsSDFSODEOD.BoAAASODEODSdfDataTable) Implements ISDFSODEODService.UpdateSequencesSdf
+            Save(Old)
+        End Sub
+
+        Public Sub UpdateSODSequenceTo1(ByVal Cycle As Integer) Implements ISDFSODEODService.UpdateSODSequenceTo1
+        End Sub
+
+        Public Function UpdateUploadStaticNPriceFromMStar(ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.UpdateUploadStaticNPriceFromMStar
+            Msg = ""
+            Err = ""
+            Return True
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,215 @@
+' Stand-in for the application server's UtilityService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_UtilityService
+
+Namespace Services
+
+    Partial Public Class UtilityService
+        Implements IUtilityService
+
+        Public Function GetBoAAANavTwrrHstProductMarketValueChartData(ByVal qFundGrpCode As String, ByVal productType As String, ByVal fromDate As Date, ByVal toDate As Date) As DsProGenFo.pBoAAANavTwrrHstProductMarketValueChartDataDataTable Implements IUtilityService.GetBoAAANavTwrrHstProductMarketValueChartData
+            Return Rows(New DsProGenFo.pBoAAANavTwrrHstProductMarketValueChartDataDataTable, "qFundGrpCode", qFundGrpCode)
+        End Function
+
+        Public Function GetDesc(ByVal field As String, ByVal tableName As String, ByVal keyColumn As String, ByVal keyValue As Object, Optional ByVal condition As String = "") As String Implements IUtilityService.GetDesc
+            Return Desc(field, tableName, keyColumn, keyValue, condition)
+        End Function
+
+        Public Function GetCompanySetting(ByVal S_Name As String) As String Implements IUtilityService.GetCompanySetting
+            Return Setting(S_Name)
+        End Function
+
+        Public Function g_dtSysNow() As Date Implements IUtilityService.g_dtSysNow
+            Return Date.Now
+        End Function
+
+        Public Function GetFendarenRunNo(ByVal prefix As String) As String Implements IUtilityService.GetFendarenRunNo
+            Return NextNo(prefix)
+        End Function
+
+        Public Function GetFendarenRunNoWithTrnCode(ByVal prefix As String, ByVal trnCode As String) As String Implements IUtilityService.GetFendarenRunNoWithTrnCode
+            Return NextNo(prefix & trnCode)
+        End Function
+
+        Public Function GetLookUpData(ByVal fieldList As String, ByVal tableName As String, Optional ByVal key As String = "", Optional ByVal criteria As String = "", Optional ByVal keyField As String = "", Optional ByVal orderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable Implements IUtilityService.GetLookUpData
+            Return LookUp(New dsSDFGeneral.GeneralLookUpDataTable, fieldList, tableName, key, criteria, keyField, orderBy)
+        End Function
+
+        Public Function GetDynamicData(Optional ByVal sql As String = "") As DataTable Implements IUtilityService.GetDynamicData
+            Return New DataTable("DynamicData")
+        End Function
+
+        Public Function GetColList(ByVal tableName As String) As dsSDFSystem.sp_DynamicSQLDataTable Implements IUtilityService.GetColList
+            Return New dsSDFSystem.sp_DynamicSQLDataTable
+        End Function
+
+        Public Function GetBoBizDate(Optional ByVal cycle As Integer = 0, Optional ByVal offset As Integer = 0) As Date Implements IUtilityService.GetBoBizDate
+            Return Calendar.BizDate(cycle, offset)
+        End Function
+
+        Public Function GetLstBizDateByDate(ByVal bizDate As Date) As Date Implements IUtilityService.GetLstBizDateByDate
+            Return Calendar.AddWorkDays(bizDate, -1)
+        End Function
+
+        Public Function GetWorkDay(ByVal startDate As Date, ByVal days As Integer, Optional ByVal countryId As String = "") As Date Implements IUtilityService.GetWorkDay
+            Return Calendar.AddWorkDays(startDate, days)
+        End Function
+
+        Public Function GetWeekDay(ByVal startDate As Date, ByVal days As Integer) As Date Implements IUtilityService.GetWeekDay
+            Return Calendar.AddWorkDays(startDate, days)
+        End Function
+
+        Public Function GetWorkDayCash(ByVal startDate As Date, ByVal days As Integer, ByVal stockCode As String) As Date Implements IUtilityService.GetWorkDayCash
+            Return Calendar.AddWorkDays(startDate, days)
+        End Function
+
+        Public Function getRollCheckDate() As Date Implements IUtilityService.getRollCheckDate
+            Return If(Setting("RollCheckDate") = "", Calendar.BizDate(0, 0), CDate(ToType(Setting("RollCheckDate"), GetType(Date))))
+        End Function
+
+        Public Function GetAgencyCurrCloseDate() As Date Implements IUtilityService.GetAgencyCurrCloseDate
+            Return Calendar.BizDate(0, 0)
+        End Function
+
+        Public Function GetAgencyLstCLoseDate(ByVal bizDate As Date) As Date Implements IUtilityService.GetAgencyLstCLoseDate
+            Return New Date(bizDate.Year, bizDate.Month, 1).AddDays(-1)
+        End Function
+
+        Public Function GetFinYearEnd(ByVal qFundCode As String, ByVal bizDate As Date) As Date Implements IUtilityService.GetFinYearEnd
+            Return New Date(bizDate.Year, 12, 31)
+        End Function
+
+        Public Sub PerformEncryptionDecryption(ByVal mode As Integer) Implements IUtilityService.PerformEncryptionDecryption
+        End Sub
+
+        Public Function GetGlobalCurrency() As String Implements IUtilityService.GetGlobalCurrency
+            Return Setting("GlobalCurrency")
+        End Function
+
+        Public Function GetFundCurrency(ByVal qFundCode As String) As String Implements IUtilityService.GetFundCurrency
+            Return Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetBaseFundCurrency(ByVal qFundCode As String) As String Implements IUtilityService.GetBaseFundCurrency
+            Return Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetStockCurrency(ByVal qStockCode As String) As String Implements IUtilityService.GetStockCurrency
+            Return Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", qStockCode)
+        End Function
+
+        Public Function GetStockName(ByVal qStockCode As String) As String Implements IUtilityService.GetStockName
+            Return Desc("StockName", "aaAAASecuritySdf", "qStockCode", qStockCode)
+        End Function
+
+        Public Function GetFundType(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundType
+            Return CInt(Val(Desc("FundType", "aaAAAFundSdf", "qFundCode", qFundCode)))
+        End Function
+
+        Public Function GetFundFXSource(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundFXSource
+            Return CInt(Val(Desc("FXSource", "aaAAAFundSdf", "qFundCode", qFundCode)))
+        End Function
+
+        Public Function GetFundCshAccruedValuation(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundCshAccruedValuation
+            Return CInt(Val(Desc("CshAccruedValuation", "aaAAAFundSdf", "qFundCode", qFundCode)))
+        End Function
+
+        Public Function GetExpFlagByFund(ByVal qFundCode As String) As Boolean Implements IUtilityService.GetExpFlagByFund
+            Return Desc("ExpFlag", "aaAAAFundSdf", "qFundCode", qFundCode).Equals("true", StringComparison.OrdinalIgnoreCase)
+        End Function
+
+        Public Function GetGSTExpFlagByFund(ByVal qFundCode As String) As Boolean Implements IUtilityService.GetGSTExpFlagByFund
+            Return Desc("GSTExpFlag", "aaAAAFundSdf", "qFundCode", qFundCode).Equals("true", StringComparison.OrdinalIgnoreCase)
+        End Function
+
+        Public Function CheckExtFundMng(ByVal qFundCode As String) As Boolean Implements IUtilityService.CheckExtFundMng
+            Return Desc("ExtFundMng", "aaAAAFundSdf", "qFundCode", qFundCode).Equals("true", StringComparison.OrdinalIgnoreCase)
+        End Function
+
+        Public Function GetCloseCycle(ByVal qFundCode As String, ByVal qStockCode As String) As Integer Implements IUtilityService.GetCloseCycle
+            Return 0
+        End Function
+
+        Public Function GetFundCycle(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundCycle
+            Return 0
+        End Function
+
+        Public Function GetStockCycle(ByVal qStockCode As String) As Integer Implements IUtilityService.GetStockCycle
+            Return 0
+        End Function
+
+        Public Function GetCashCycle(ByVal qFundCode As String, Optional ByVal qStockCode As String = "") As Integer Implements IUtilityService.GetCashCycle
+            Return 0
+        End Function
+
+        Public Function GetNoOfSettleDays(ByVal qExchgCode As String, ByVal qStockCode As String) As Integer Implements IUtilityService.GetNoOfSettleDays
+            Return CInt(Val(Desc("SettlementLeg", "aaAAAExchangeSdf", "qExchgCode", qExchgCode)))
+        End Function
+
+        Public Function CheckRecExist(ByVal field As String, ByVal value As String, ByVal tableName As String, Optional ByVal condition As String = "") As Boolean Implements IUtilityService.CheckRecExist
+            Return Desc(field, tableName, field, value, condition) <> ""
+        End Function
+
+        Public Function CurrencyRound(ByVal amount As Decimal, ByVal currencyCode As String) As Decimal Implements IUtilityService.CurrencyRound
+            Return Math.Round(amount, 2, MidpointRounding.AwayFromZero)
+        End Function
+
+        Public Function CustomRound(ByVal amount As Decimal, ByVal decimalPoint As Integer, ByVal roundOption As Integer) As Decimal Implements IUtilityService.CustomRound
+            Return Calendar.Round(amount, decimalPoint, roundOption)
+        End Function
+
+        Public Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal fxSource As Integer = 0) As Decimal Implements IUtilityService.GetExchangeRate
+            Return 1D
+        End Function
+
+        Public Function GetAmountByCcyPairExchg(ByVal currencyPair As String, ByVal baseCurrency As String, ByVal amount As Decimal, ByVal rate As Decimal) As Decimal Implements IUtilityService.GetAmountByCcyPairExchg
+            Return amount * rate
+        End Function
+
+        Public Function CalcCcyPairExchgRate(ByVal currencyPair As String, ByVal currencyCode As String, ByVal firstAmount As Decimal, ByVal secondCurrency As String, ByVal secondAmount As Decimal) As Decimal Implements IUtilityService.CalcCcyPairExchgRate
+            Return If(firstAmount = 0, 0D, Math.Abs(secondAmount / firstAmount))
+        End Function
+
+        Public Function GetTaxRateByTaxCodeNDate(ByVal taxCode As String, ByVal taxDate As Date, ByVal qCountryID As String, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal trnCode As String = "") As Decimal Implements IUtilityService.GetTaxRateByTaxCodeNDate
+            Return 0D
+        End Function
+
+        Public Function GetTaxFixAmtByTaxCodeNDate(ByVal taxCode As String, ByVal taxDate As Date, ByVal qCountryID As String, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal trnCode As String = "") As Decimal Implements IUtilityService.GetTaxFixAmtByTaxCodeNDate
+            Return 0D
+        End Function
+
+        Public Function GetBndYieldTolerance() As Decimal Implements IUtilityService.GetBndYieldTolerance
+            Return CDec(Val(Setting("BndYieldTolerance")))
+        End Function
+
+        Public Function GetTranInvType(ByVal qFundCode As String, ByVal qStockCode As String, ByVal productType As String, ByVal tradeDate As Date, ByVal trnCode As String, ByVal isBuy As Boolean) As String Implements IUtilityService.GetTranInvType
+            Return Desc("qInvType", "aaAAAFundSdf", "qFundCode", qFundCode)
+        End Function
+
+        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal securityType As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As String = "") As Boolean Implements IUtilityService.AutoCreateSecurity
+            Insert("aaAAASecuritySdf", "qStockCode", qStockCode, "StockName", stockName, "qProductType", productType)
+            Return True
+        End Function
+
+        Public Function DownloadFileBytes(ByVal folder As String, ByVal fileName As String) As Byte() Implements IUtilityService.DownloadFileBytes
+            Return Files.Read(folder, fileName)
+        End Function
+
+        Public Sub UploadFileBytes(ByVal fileName As String, ByVal folder As String, ByVal U_ID As String, ByVal data As Byte()) Implements IUtilityService.UploadFileBytes
+            Files.Write(folder, fileName, data)
+        End Sub
+
+        Public Function GenerateAndDownloadISSHoldingReportBytes(ByVal reportDate As Date, ByVal qFundGrpCode As String) As Byte() Implements IUtilityService.GenerateAndDownloadISSHoldingReportBytes
+            Return New Byte() {}
+        End Function
+
+        Public Function GetBoAAAPositionMstHstByFundGrpDate(ByVal CmbFundGrp As String, ByVal DtDate As Date) As DsProGenFo.BoAAAPositionMstHst_OverviewDataTable Implements IUtilityService.GetBoAAAPositionMstHstByFundGrpDate
+            Return Rows(New DsProGenFo.BoAAAPositionMstHst_OverviewDataTable)
+        End Function
+
+        Public Function StockViewDropdownList(ByVal m_sProductType As String, ByVal strKeyLike As String, ByVal GetBoBizDate As Date) As dsSDFCommon.StockViewDropListDataTable Implements IUtilityService.StockViewDropdownList
+            Return Rows(New dsSDFCommon.StockViewDropListDataTable)
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,309 @@
+' Stand-in for the application server's database: one in-memory DataSet loaded from Data/*.xml.
+Imports System.Globalization
+Imports System.IO
+Imports System.Xml
+
+''' <summary>
+''' The server's data: each Data/*.xml file holds rows of one or more tables (an element per row,
+''' a child element per column); files naming the same table add to it. The helpers below are
+''' what the service operations answer with.
+''' </summary>
+Public Module Store
+
+    Private ReadOnly s_Lock As New Object
+    Private s_Data As New DataSet("Store")
+    Private ReadOnly s_RunNo As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
+
+    ''' <summary>Loads every .xml file of the folder into a new store.</summary>
+    Public Sub Load(ByVal dataDir As String)
+        SyncLock s_Lock
+            Dim data As New DataSet("Store")
+            data.EnforceConstraints = False
+            If Directory.Exists(dataDir) Then
+                For Each file As String In Directory.GetFiles(dataDir, "*.xml").OrderBy(Function(f) f)
+                    Dim part As New DataSet()
+                    part.ReadXml(file)
+                    data.Merge(part, False, MissingSchemaAction.Add)
+                Next
+            End If
+            For Each table As DataTable In data.Tables
+                table.AcceptChanges()
+            Next
+            s_Data = data
+            s_RunNo.Clear()
+        End SyncLock
+    End Sub
+
+    ''' <summary>The store's table of that name (an empty one when the store has none).</summary>
+    Public Function Table(ByVal name As String) As DataTable
+        SyncLock s_Lock
+            If Not s_Data.Tables.Contains(name) Then s_Data.Tables.Add(name)
+            Return s_Data.Tables(name)
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' Fills the result with the store's rows of its table whose columns match the pairs given
+    ''' (column name, value, column name, value ...); a value of Nothing matches any row.
+    ''' </summary>
+    Public Function Rows(Of T As DataTable)(ByVal result As T, ByVal ParamArray columnValues() As Object) As T
+        Return RowsWhere(result, Function(row) Matches(row, columnValues))
+    End Function
+
+    ''' <summary>Fills the result with the store's rows of its table that the condition accepts.</summary>
+    Public Function RowsWhere(Of T As DataTable)(ByVal result As T, ByVal condition As Func(Of DataRow, Boolean)) As T
+        SyncLock s_Lock
+            Dim source As DataTable = Table(result.TableName)
+            Dim enforce As Boolean = result.DataSet IsNot Nothing AndAlso result.DataSet.EnforceConstraints
+            result.BeginLoadData()
+            For Each row As DataRow In source.Rows
+                If row.RowState = DataRowState.Deleted OrElse Not condition(row) Then Continue For
+                Dim target As DataRow = result.NewRow()
+                For Each column As DataColumn In result.Columns
+                    If source.Columns.Contains(column.ColumnName) Then
+                        target(column) = ToType(row(column.ColumnName), column.DataType)
+                    End If
+                Next
+                result.Rows.Add(target)
+            Next
+            result.EndLoadData()
+            result.AcceptChanges()
+            Return result
+        End SyncLock
+    End Function
+
+    ''' <summary>True when the row's date column lies from fromDate up to toDate (inclusive, whole days).</summary>
+    Public Function InRange(ByVal row As DataRow, ByVal column As String, ByVal fromDate As Date, ByVal toDate As Date) As Boolean
+        If Not row.Table.Columns.Contains(column) OrElse IsDBNull(row(column)) Then Return False
+        Dim value As Date = CDate(ToType(row(column), GetType(Date)))
+        Return value >= fromDate.Date AndAlso value < toDate.Date.AddDays(1)
+    End Function
+
+    ''' <summary>True when every (column, value) pair given matches the row.</summary>
+    Public Function Matches(ByVal row As DataRow, ByVal columnValues() As Object) As Boolean
+        For i As Integer = 0 To columnValues.Length - 2 Step 2
+            Dim column As String = CStr(columnValues(i))
+            Dim value As Object = columnValues(i + 1)
+            If value Is Nothing Then Continue For
+            If Not row.Table.Columns.Contains(column) OrElse Not Same(row(column), value) Then Return False
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Applies the rows sent by their RowState: added rows are inserted (an identity column is
+    ''' numbered), modified rows update and deleted rows remove the store's row of the same key.
+    ''' The table sent comes back accepted, holding the values stored; the count is of rows applied.
+    ''' </summary>
+    Public Function Save(ByVal changes As DataTable) As Integer
+        If changes Is Nothing Then Return 0
+        Dim count As Integer = 0
+        SyncLock s_Lock
+            Dim store As DataTable = Table(changes.TableName)
+            For Each column As DataColumn In changes.Columns
+                If Not store.Columns.Contains(column.ColumnName) Then
+                    store.Columns.Add(column.ColumnName, If(store.Rows.Count = 0, column.DataType, GetType(String)))
+                End If
+            Next
+            For Each row As DataRow In changes.Rows.Cast(Of DataRow).ToArray()
+                Select Case row.RowState
+                    Case DataRowState.Added
+                        For Each column As DataColumn In changes.Columns
+                            If column.AutoIncrement Then row(column) = NextIdentity(store, column.ColumnName)
+                        Next
+                        Dim target As DataRow = store.NewRow()
+                        CopyValues(row, target, DataRowVersion.Current)
+                        store.Rows.Add(target)
+                        count += 1
+                    Case DataRowState.Modified
+                        Dim target As DataRow = FindStored(store, row)
+                        If target IsNot Nothing Then
+                            CopyValues(row, target, DataRowVersion.Current)
+                            count += 1
+                        End If
+                    Case DataRowState.Deleted
+                        Dim target As DataRow = FindStored(store, row)
+                        If target IsNot Nothing Then
+                            store.Rows.Remove(target)
+                            count += 1
+                        End If
+                End Select
+            Next
+            store.AcceptChanges()
+            changes.AcceptChanges()
+        End SyncLock
+        Return count
+    End Function
+
+    ''' <summary>Saves every table of the dataset sent.</summary>
+    Public Function SaveAll(ByVal changes As DataSet) As Integer
+        Dim count As Integer = 0
+        If changes Is Nothing Then Return 0
+        For Each table As DataTable In changes.Tables
+            count += Save(table)
+        Next
+        Return count
+    End Function
+
+    ''' <summary>Adds a row to the store's table holding the (column, value) pairs given.</summary>
+    Public Sub Insert(ByVal tableName As String, ByVal ParamArray columnValues() As Object)
+        SyncLock s_Lock
+            Dim store As DataTable = Table(tableName)
+            Dim row As DataRow = store.NewRow()
+            For i As Integer = 0 To columnValues.Length - 2 Step 2
+                Dim column As String = CStr(columnValues(i))
+                If Not store.Columns.Contains(column) Then store.Columns.Add(column, GetType(String))
+                row(column) = ToType(columnValues(i + 1), store.Columns(column).DataType)
+            Next
+            store.Rows.Add(row)
+            store.AcceptChanges()
+        End SyncLock
+    End Sub
+
+    ''' <summary>Removes the store's rows of the table that match the pairs given.</summary>
+    Public Function Delete(ByVal tableName As String, ByVal ParamArray columnValues() As Object) As Integer
+        SyncLock s_Lock
+            Dim store As DataTable = Table(tableName)
+            Dim found As DataRow() = store.Rows.Cast(Of DataRow).Where(Function(r) Matches(r, columnValues)).ToArray()
+            For Each row As DataRow In found
+                store.Rows.Remove(row)
+            Next
+            Return found.Length
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' The field of the first row of the table whose key column holds the value, as text ("" when
+    ''' none); a condition of the form "AND column = 'value' ..." narrows the rows where it can be read.
+    ''' </summary>
+    Public Function Desc(ByVal field As String, ByVal tableName As String, ByVal keyColumn As String, ByVal keyValue As Object, Optional ByVal condition As String = "") As String
+        SyncLock s_Lock
+            Dim store As DataTable = Table(tableName)
+            If Not store.Columns.Contains(field) OrElse Not store.Columns.Contains(keyColumn) Then Return ""
+            Dim candidates As IEnumerable(Of DataRow) = store.Rows.Cast(Of DataRow)
+            Dim filter As String = If(condition, "").Trim()
+            If filter.StartsWith("AND ", StringComparison.OrdinalIgnoreCase) Then filter = filter.Substring(4)
+            If filter <> "" Then
+                Try
+                    candidates = store.Select(filter)
+                Catch ex As Exception
+                End Try
+            End If
+            For Each row As DataRow In candidates
+                If Same(row(keyColumn), keyValue) Then Return If(Text(row(field)), "")
+            Next
+            Return ""
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' A look-up list: the fields ("A|B|...") of the store table's rows that meet the criteria (a
+    ''' condition the store can't read is left out) and whose key field (the first field unless
+    ''' named) starts with the key, sorted by orderBy or the key field.
+    ''' </summary>
+    Public Function LookUp(Of T As DataTable)(ByVal result As T, ByVal fieldList As String, ByVal tableName As String, ByVal key As String, ByVal criteria As String, ByVal keyField As String, ByVal orderBy As String) As T
+        SyncLock s_Lock
+            Dim source As DataTable = Table(tableName)
+            Dim fields As String() = If(fieldList, "").Split("|"c).Select(Function(f) f.Trim()).Where(Function(f) source.Columns.Contains(f)).ToArray()
+            If String.IsNullOrEmpty(keyField) AndAlso fields.Length > 0 Then keyField = fields(0)
+            For Each field As String In fields
+                If Not result.Columns.Contains(field) Then result.Columns.Add(field, source.Columns(field).DataType)
+            Next
+            Dim found As DataRow()
+            Try
+                found = source.Select(If(criteria, ""), If(String.IsNullOrEmpty(orderBy) OrElse Not source.Columns.Contains(orderBy), If(keyField, ""), orderBy))
+            Catch ex As Exception
+                found = source.Select()
+            End Try
+            For Each row As DataRow In found
+                If Not String.IsNullOrEmpty(key) AndAlso source.Columns.Contains(keyField) AndAlso Not If(Text(row(keyField)), "").StartsWith(key.Trim().TrimEnd("%"c), StringComparison.OrdinalIgnoreCase) Then Continue For
+                Dim target As DataRow = result.NewRow()
+                For Each column As DataColumn In result.Columns
+                    If source.Columns.Contains(column.ColumnName) Then target(column) = ToType(row(column.ColumnName), column.DataType)
+                Next
+                result.Rows.Add(target)
+            Next
+            result.AcceptChanges()
+            Return result
+        End SyncLock
+    End Function
+
+    ''' <summary>The S_Value of the company setting (_Setting row) of that name, "" when none.</summary>
+    Public Function Setting(ByVal name As String) As String
+        Return Desc("S_Value", "_Setting", "S_Name", name)
+    End Function
+
+    ''' <summary>The next running number of the prefix: the prefix and eight digits.</summary>
+    Public Function NextNo(ByVal prefix As String) As String
+        SyncLock s_Lock
+            Dim n As Integer = 0
+            s_RunNo.TryGetValue(prefix, n)
+            n += 1
+            s_RunNo(prefix) = n
+            Return prefix & n.ToString("00000000")
+        End SyncLock
+    End Function
+
+    ''' <summary>The value as the store keeps it in a text column (dates and numbers in invariant form).</summary>
+    Public Function Text(ByVal value As Object) As String
+        If value Is Nothing OrElse IsDBNull(value) Then Return Nothing
+        If TypeOf value Is Date Then Return XmlConvert.ToString(CDate(value), XmlDateTimeSerializationMode.Unspecified)
+        If TypeOf value Is Boolean Then Return If(CBool(value), "true", "false")
+        If TypeOf value Is Byte() Then Return Convert.ToBase64String(CType(value, Byte()))
+        If TypeOf value Is IFormattable Then Return CType(value, IFormattable).ToString(Nothing, CultureInfo.InvariantCulture)
+        Return value.ToString()
+    End Function
+
+    ''' <summary>The stored value converted to the column type asked for (DBNull for no value).</summary>
+    Public Function ToType(ByVal value As Object, ByVal type As Type) As Object
+        If value Is Nothing OrElse IsDBNull(value) Then Return DBNull.Value
+        If type.IsInstanceOfType(value) Then Return value
+        If type Is GetType(String) Then Return Text(value)
+        Dim s As String = Text(value).Trim()
+        If s = "" Then Return DBNull.Value
+        If type Is GetType(Date) Then Return Date.Parse(s, CultureInfo.InvariantCulture)
+        If type Is GetType(Boolean) Then Return s = "1" OrElse s.Equals("true", StringComparison.OrdinalIgnoreCase) OrElse s.Equals("Y", StringComparison.OrdinalIgnoreCase)
+        If type Is GetType(Guid) Then Return New Guid(s)
+        If type Is GetType(Byte()) Then Return Convert.FromBase64String(s)
+        If type Is GetType(TimeSpan) Then Return TimeSpan.Parse(s, CultureInfo.InvariantCulture)
+        Return Convert.ChangeType(s, type, CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>True when the stored value equals the value given (text compared without case).</summary>
+    Public Function Same(ByVal stored As Object, ByVal value As Object) As Boolean
+        If value Is Nothing OrElse IsDBNull(value) Then Return stored Is Nothing OrElse IsDBNull(stored)
+        If stored Is Nothing OrElse IsDBNull(stored) Then Return False
+        Try
+            If TypeOf value Is String Then Return String.Equals(Text(stored).Trim(), CStr(value).Trim(), StringComparison.OrdinalIgnoreCase)
+            Return Object.Equals(ToType(stored, value.GetType()), value)
+        Catch ex As FormatException
+            Return False
+        End Try
+    End Function
+
+    Private Sub CopyValues(ByVal source As DataRow, ByVal target As DataRow, ByVal version As DataRowVersion)
+        For Each column As DataColumn In source.Table.Columns
+            target(column.ColumnName) = ToType(source(column, version), target.Table.Columns(column.ColumnName).DataType)
+        Next
+    End Sub
+
+    Private Function FindStored(ByVal store As DataTable, ByVal row As DataRow) As DataRow
+        Dim keys As DataColumn() = row.Table.PrimaryKey
+        If keys.Length = 0 Then
+            keys = row.Table.Columns.Cast(Of DataColumn).Where(Function(c) Not IsDBNull(row(c, DataRowVersion.Original))).ToArray()
+        End If
+        For Each stored As DataRow In store.Rows
+            If keys.All(Function(c) Same(stored(c.ColumnName), row(c, DataRowVersion.Original))) Then Return stored
+        Next
+        Return Nothing
+    End Function
+
+    Private Function NextIdentity(ByVal store As DataTable, ByVal column As String) As Long
+        Dim max As Long = 0
+        For Each row As DataRow In store.Rows
+            If Not IsDBNull(row(column)) Then max = Math.Max(max, Convert.ToInt64(row(column), CultureInfo.InvariantCulture))
+        Next
+        Return max + 1
+    End Function
+
+End Module

@@ -1,0 +1,34 @@
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraBars.Navigation.TabPane on a TabControl.
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace DevExpress.XtraBars.Navigation
+    Public Class TabPane
+        Inherits TabControl
+
+        Public Sub New()
+            Pages = New TabPanePageCollection(Me)
+        End Sub
+
+        Public ReadOnly Property Pages As TabPanePageCollection
+        Public Property RegularSize As Size
+
+        Public Property SelectedPage As NavigationPageBase
+            Get
+                Return TryCast(SelectedTab, NavigationPageBase)
+            End Get
+            Set(value As NavigationPageBase)
+                If value IsNot Nothing AndAlso TabPages.Contains(value) Then SelectedTab = value
+            End Set
+        End Property
+
+        Public Property SelectedPageIndex As Integer
+            Get
+                Return SelectedIndex
+            End Get
+            Set(value As Integer)
+                SelectedIndex = value
+            End Set
+        End Property
+    End Class
+End Namespace

@@ -1,0 +1,6 @@
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraCharts.SplineSeriesView.
+Namespace DevExpress.XtraCharts
+    Public Class SplineSeriesView
+        Inherits LineSeriesView
+    End Class
+End Namespace

@@ -1,0 +1,9 @@
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraEditors.Calendar.CalendarHitInfoType (enumeration).
+Namespace DevExpress.XtraEditors.Calendar
+    Public Enum CalendarHitInfoType
+        Unknown
+        DayNumberArea
+        HeaderViewCellCaption
+        Header
+    End Enum
+End Namespace

@@ -1,0 +1,37 @@
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraEditors.XtraMessageBox (shows a MessageBox and answers the button pressed).
+Namespace DevExpress.XtraEditors
+    Public NotInheritable Class XtraMessageBox
+        Private Sub New()
+        End Sub
+        Public Shared Function Show(text As String) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(text)
+        End Function
+        Public Shared Function Show(text As String, caption As String) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(text, caption)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As System.Windows.Forms.MessageBoxButtons) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(text, caption, buttons)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As System.Windows.Forms.MessageBoxButtons, icon As System.Windows.Forms.MessageBoxIcon) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As System.Windows.Forms.MessageBoxButtons, icon As System.Windows.Forms.MessageBoxIcon, defaultButton As System.Windows.Forms.MessageBoxDefaultButton) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(text, caption, buttons, icon, defaultButton)
+        End Function
+        Public Shared Function Show(owner As System.Windows.Forms.IWin32Window, text As String) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(owner, text)
+        End Function
+        Public Shared Function Show(owner As System.Windows.Forms.IWin32Window, text As String, caption As String) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(owner, text, caption)
+        End Function
+        Public Shared Function Show(owner As System.Windows.Forms.IWin32Window, text As String, caption As String, buttons As System.Windows.Forms.MessageBoxButtons) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(owner, text, caption, buttons)
+        End Function
+        Public Shared Function Show(owner As System.Windows.Forms.IWin32Window, text As String, caption As String, buttons As System.Windows.Forms.MessageBoxButtons, icon As System.Windows.Forms.MessageBoxIcon) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(owner, text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(owner As System.Windows.Forms.IWin32Window, text As String, caption As String, buttons As System.Windows.Forms.MessageBoxButtons, icon As System.Windows.Forms.MessageBoxIcon, defaultButton As System.Windows.Forms.MessageBoxDefaultButton) As System.Windows.Forms.DialogResult
+            Return System.Windows.Forms.MessageBox.Show(owner, text, caption, buttons, icon, defaultButton)
+        End Function
+    End Class
+End Namespace

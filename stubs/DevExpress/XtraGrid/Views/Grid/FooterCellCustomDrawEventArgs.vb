@@ -1,0 +1,25 @@
+' Stand-in for the DevExpress grid suite's DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs (event data).
+Namespace DevExpress.XtraGrid.Views.Grid
+    Public Class FooterCellCustomDrawEventArgs
+        Inherits EventArgs
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(column As DevExpress.XtraGrid.Columns.GridColumn, rowHandle As Integer, graphics As System.Drawing.Graphics, bounds As System.Drawing.Rectangle, appearance As DevExpress.Utils.AppearanceObject)
+            Me.Column = column
+            Me.RowHandle = rowHandle
+            Me.Graphics = graphics
+            Me.Bounds = bounds
+            Me.Appearance = appearance
+        End Sub
+
+        Public Property Column As DevExpress.XtraGrid.Columns.GridColumn
+        Public Property RowHandle As Integer
+        Public Property Graphics As System.Drawing.Graphics
+        Public Property Bounds As System.Drawing.Rectangle
+        Public Property Appearance As DevExpress.Utils.AppearanceObject
+        Public Property Handled As Boolean
+        Public Property Info As DevExpress.XtraGrid.Views.Grid.FooterCellInfoArgs
+    End Class
+End Namespace

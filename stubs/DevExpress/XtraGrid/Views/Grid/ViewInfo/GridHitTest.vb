@@ -1,0 +1,12 @@
+' Stand-in for the DevExpress grid suite's DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest (what lies under a point).
+Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
+    Public Enum GridHitTest
+        None
+        RowCell
+        RowIndicator
+        Column
+        ColumnPanel
+        Footer
+        EmptyRow
+    End Enum
+End Namespace

@@ -1,0 +1,9 @@
+' Stand-in for the DevExpress WinForms suite: the table cell of a DevExpress.XtraLayout.LayoutControlItem (kept).
+Namespace DevExpress.XtraLayout
+    Public Class OptionsTableLayoutItem
+        Public Property ColumnIndex As Integer
+        Public Property RowIndex As Integer
+        Public Property ColumnSpan As Integer = 1
+        Public Property RowSpan As Integer = 1
+    End Class
+End Namespace

@@ -1,0 +1,15 @@
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraWizard.WizardPageChangedEventArgs.
+Namespace DevExpress.XtraWizard
+    Public Class WizardPageChangedEventArgs
+        Inherits WizardPageEventArgs
+
+        Public Sub New(prevPage As BaseWizardPage, page As BaseWizardPage, direction As Direction)
+            MyBase.New(page)
+            Me.PrevPage = prevPage
+            Me.Direction = direction
+        End Sub
+
+        Public ReadOnly Property PrevPage As BaseWizardPage
+        Public ReadOnly Property Direction As Direction
+    End Class
+End Namespace

@@ -1,0 +1,7 @@
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraWizard.WizardStyle.
+Namespace DevExpress.XtraWizard
+    Public Enum WizardStyle
+        Wizard97
+        WizardAero
+    End Enum
+End Namespace
