@@ -37,7 +37,7 @@ Public Class FormACPricingRecord
     ''' </summary>
     Private dNav As Double
     Private iPoolNo As Integer
-    Private Sub gvParam_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs)
+    Private Sub gvParam_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles gvParam.CustomDrawCell
 
         Try
             If e.Column.FieldName <> "Items" Then
@@ -50,7 +50,7 @@ Public Class FormACPricingRecord
         End Try
 
     End Sub
-    Private Sub gvAssetVal_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs)
+    Private Sub gvAssetVal_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles gvAssetVal.CustomDrawCell
 
         Try
             If e.Column.FieldName <> "Items" Then
@@ -81,7 +81,7 @@ Public Class FormACPricingRecord
         End Try
 
     End Sub
-    Private Sub gvCheck_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs)
+    Private Sub gvCheck_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles gvCheck.CustomDrawCell
 
         Try
             If e.Column.FieldName <> "Items" Then

@@ -1,5 +1,5 @@
 Imports DevExpress.XtraEditors
-Imports ObreRo.FendarenServiceRef
+Imports FendarenServiceRef
 Partial Public Class FormAgent
     Inherits DevExpress.XtraEditors.XtraForm
 

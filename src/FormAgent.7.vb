@@ -124,7 +124,7 @@ Partial Public Class FormAgent
 
         Try
 
-            Dim DT As New Data.DataTable
+            Dim DT As New System.Data.DataTable
 
             ' Every row of the underlying table is set, including rows hidden by a grid filter.
             DT = gcAgtProduct.DataSource
@@ -267,7 +267,7 @@ Partial Public Class FormAgent
                 Dim CheckLicenseArr As String = FendarenServices.UtilityService.GetDesc("qComAssetClass", "_AgentLicenseAssetSdf", "LicenseType", LicenseCode, "")
                 Dim CheckLicenseArr2() As String = CheckLicenseArr.Split("|")
 
-                Dim Dt As Data.DataTable
+                Dim Dt As System.Data.DataTable
 
                 'Remove all the eligibility first before refreshing it again
                 Dt = gcAgtProduct.DataSource
@@ -431,7 +431,7 @@ Partial Public Class FormAgent
 
                 Dim CheckLicenseArr As String = gvAgentLending.GetFocusedRowCellValue(gccLendingLicenseType)
 
-                Dim Dt As Data.DataTable
+                Dim Dt As System.Data.DataTable
 
                 'Remove all the eligibility first before refreshing it again
                 Dt = gcAgtProduct.DataSource

@@ -1,7 +1,7 @@
-Imports ObreRo.FendarenServiceRef.RS_CapitalService
-Imports ObreRo.FendarenServiceRef
+Imports FendarenServiceRef.RS_CapitalService
+Imports FendarenServiceRef
 Imports DevExpress.XtraEditors
-Imports ObreRo.FendarenServiceRef.RS_CapitalService.DsCapitalGen
+Imports FendarenServiceRef.RS_CapitalService.DsCapitalGen
 Imports FendarenCommonLib
 Imports CrystalDecisions.CrystalReports.Engine
 Imports DevExpress.Data.Filtering
@@ -20,12 +20,12 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Imports DevExpress.XtraEditors.Mask
 Imports DevExpress.XtraEditors.DXErrorProvider
 Imports ObreRo.TargetPortfolioParam
-Imports ObreRo.FendarenServiceRef.RS_RadarPortFolio
+Imports FendarenServiceRef.RS_RadarPortFolio
 Imports DevExpress.XtraCharts.Native
 Imports DevExpress.XtraCharts
 Imports DevExpress.XtraGauges.Core.Drawing.Printing
 Imports Newtonsoft.Json
-Imports bll = ObreRo.FendarenServiceRef
+Imports bll = FendarenServiceRef
 
 Partial Public Class FormCYDATRAWithdrawalProcess
     Inherits DevExpress.XtraEditors.XtraForm
@@ -66,7 +66,7 @@ Partial Public Class FormCYDATRAWithdrawalProcess
                     v_sSettCurr = CStr(Me.cmbSettCurr.Text)
                 End If
 
-                Dim v_sTrnByBatchID As RS_CapitalService.DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable
+                Dim v_sTrnByBatchID As FendarenServiceRef.RS_CapitalService.DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable
                 If v_sMode = 3 Then
                     v_sTrnByBatchID = FendarenServiceRef.FendarenServices.CapitalService.GetCYDATRAWithdrawalByBatchIDStatusCurrency(v_sBatchNum, "A", v_sSettCurr, v_sPayCurr)
                 ElseIf v_sMode = 2 Then
@@ -170,7 +170,7 @@ Partial Public Class FormCYDATRAWithdrawalProcess
                             ' end balances on its process date.
                             If dtCapital(j).Item("Type") = "FULL" Then
 
-                                Dim dtCashBalanceSheet = New RS_RadarPortFolio.DsProGenBo.sp_AccountMovementDataTable
+                                Dim dtCashBalanceSheet = New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.sp_AccountMovementDataTable
                                 dtCashBalanceSheet = FendarenServiceRef.FendarenServices.RadarPortFolioService.AccountMovement(CDate(dtCapital(j).Item("ProcessDate")), CDate(dtCapital(j).Item("ProcessDate")), dtCapital(j).Item("qFundCode"), dtCapital(j).Item("qFundCode"), g_CurrentCompanyID)
 
                                 For Each dr As DataRow In dtCashBalanceSheet.Rows

@@ -145,7 +145,7 @@ Public Class FormCurrencyPairSdf
                         ' must be set by Cmb_EditValueChanged before saving.
                         DRCcyPair.qCurrencyPair = Trim(lblCurrencyPair.Text)
                         DRCcyPair.CurrencyName = txtDescription.Text
-                        DRCcyPair.KeyInDate = g_dtSysNow()
+                        DRCcyPair.KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
                         DRCcyPair.KeyInBy = SecurityManager.CurrentUser.U_ID
 
                         DTCcyPair.Rows.Add(DRCcyPair)
@@ -161,7 +161,7 @@ Public Class FormCurrencyPairSdf
 
                     ' Update existing record
                     DTCcyPair(0).CurrencyName = txtDescription.Text
-                    DTCcyPair(0).KeyInDate = g_dtSysNow()
+                    DTCcyPair(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
                     DTCcyPair(0).KeyInBy = SecurityManager.CurrentUser.U_ID
                     Call SDFRateRefService.UpdateCurrencyPairSdf(DTCcyPair)
 

@@ -14,20 +14,8 @@ Imports DevExpress.Utils
 Imports DevExpress.XtraLayout
 Imports FendarenCommonLib
 
-Partial Public Class FormDevEvtNUnderlyingCalsavo
+Partial Public Class FormDevEvtNUnderlyingSdf
     Inherits DevExpress.XtraEditors.XtraForm
-
-    ''' <summary>
-    ''' Number of the most recently added underlying, passed on as the tab number for its controls.
-    ''' </summary>
-    Private iNoUL As Integer
-    Friend WithEvents txtKOSettLag1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtULOthCode1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents xtcUL As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents cmbULCode1 As FendarenControls.FendarenLookUpEdit
-    Friend WithEvents txtCallStrikePricePerc1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents txtCallStrikePrice1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents chkFixCallStrikePrice1 As DevExpress.XtraEditors.CheckEdit
 
     ''' <summary>
     ''' Recursively rebuilds the controls of one tab under newParentControl for underlying number
@@ -266,7 +254,7 @@ Partial Public Class FormDevEvtNUnderlyingCalsavo
 
         Dim l_repCmbItem As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit = v_ObjCtrl.Properties
         Dim l_str, l_strHead, l_strSizes, l_strTablename As String
-        Dim l_dtGeneralLookUp As New RS_UtilityService.dsCALSAVOGeneral.GeneralLookUpDataTable
+        Dim l_dtGeneralLookUp As New RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
 
         Try
             With v_ObjCtrl
@@ -321,6 +309,24 @@ Partial Public Class FormDevEvtNUnderlyingCalsavo
             DuplicateTabPage(iNoUL)
 
             xtcUL.SelectedTabPage = xtcUL.TabPages(iNoUL)
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub xtcUL_CloseButtonClick(sender As Object, e As EventArgs) Handles xtcUL.CloseButtonClick
+        Try
+            ' Only the most recently added underlying closes: the coupon tab and underlying 1 stay,
+            ' and the other tabs keep the numbers their controls are named by.
+            Dim page As XtraTabPage = CType(e, DevExpress.XtraTab.ViewInfo.ClosePageButtonEventArgs).Page
+            If iNoUL > 1 AndAlso page Is xtcUL.TabPages(iNoUL) Then
+                xtcUL.TabPages.Remove(page)
+                page.Dispose()
+                iNoUL -= 1
+                xtcUL.SelectedTabPage = xtcUL.TabPages(iNoUL)
+            End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw

@@ -91,6 +91,7 @@ Partial Public Class FormDevEvtNUnderlyingSdf
         AddHandler Me.chkFixCouponRate1.CheckedChanged, AddressOf chkFixCouponRate_CheckedChanged
         AddHandler Me.gvDevEvtMngt1.CellValueChanged, AddressOf gvDevEvtMngt_CellValueChanged
         AddHandler Me.txtCallStrikePricePerc1.EditValueChanged, AddressOf txtCallStrikePricePerc_EditValueChanged
+        AddHandler Me.txtCallStrikePrice1.EditValueChanged, AddressOf txtCallStrikePrice_EditValueChanged
         AddHandler Me.txtStrikePerc1.EditValueChanged, AddressOf txtStrikePerc_EditValueChanged
         AddHandler Me.txtStrikePrice1.EditValueChanged, AddressOf txtStrikePrice_EditValueChanged
         AddHandler Me.txtKIPerc1.EditValueChanged, AddressOf txtKIPerc_EditValueChanged

@@ -152,8 +152,8 @@ Partial Public Class FormDevEvtNUnderlyingSdf
             If gc IsNot Nothing Then
                 Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(gc.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                 If gv IsNot Nothing Then
-                    Dim ntDTAcrErn As New dsSDFDer.aaDerCouponEventMngtSdfDataTable
-                    ntDTAcrErn = DirectCast(gc.DataSource, dsSDFDer.aaDerCouponEventMngtSdfDataTable)
+                    Dim ntDTAcrErn As New RS_SDFDer.dsSDFDer.aaDerCouponEventMngtSdfDataTable
+                    ntDTAcrErn = DirectCast(gc.DataSource, RS_SDFDer.dsSDFDer.aaDerCouponEventMngtSdfDataTable)
                     ' With the reset flag at 0 the bound table is extended or trimmed in place.
                     ' Otherwise a fresh table is bound, so every period is regenerated from the
                     ' issue date.
@@ -162,7 +162,7 @@ Partial Public Class FormDevEvtNUnderlyingSdf
                         gv.RefreshData()
                         gv.BestFitColumns()
                     Else
-                        ntDTAcrErn = New dsSDFDer.aaDerCouponEventMngtSdfDataTable
+                        ntDTAcrErn = New RS_SDFDer.dsSDFDer.aaDerCouponEventMngtSdfDataTable
                         LoadCpnObservationPeriod(ntDTAcrErn)
                         gc.DataSource = ntDTAcrErn
                         gv.RefreshData()
@@ -180,14 +180,14 @@ Partial Public Class FormDevEvtNUnderlyingSdf
                 If gc IsNot Nothing Then
                     Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(gc.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                     If gv IsNot Nothing Then
-                        Dim ntDTAcrErn As New dsSDFDer.aaDerEventMngtSdfDataTable
-                        ntDTAcrErn = DirectCast(gc.DataSource, dsSDFDer.aaDerEventMngtSdfDataTable)
+                        Dim ntDTAcrErn As New RS_SDFDer.dsSDFDer.aaDerEventMngtSdfDataTable
+                        ntDTAcrErn = DirectCast(gc.DataSource, RS_SDFDer.dsSDFDer.aaDerEventMngtSdfDataTable)
                         If ntDTAcrErn IsNot Nothing AndAlso iResetObsPeriod = 0 Then
                             LoadEvtObservationPeriod(ntDTAcrErn)
                             gv.RefreshData()
                             gv.BestFitColumns()
                         Else
-                            ntDTAcrErn = New dsSDFDer.aaDerEventMngtSdfDataTable
+                            ntDTAcrErn = New RS_SDFDer.dsSDFDer.aaDerEventMngtSdfDataTable
                             LoadEvtObservationPeriod(ntDTAcrErn)
                             gc.DataSource = ntDTAcrErn
                             gv.RefreshData()
@@ -200,7 +200,7 @@ Partial Public Class FormDevEvtNUnderlyingSdf
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
-    Private Sub LoadEvtObservationPeriod(ByRef v_DT As dsSDFDer.aaDerEventMngtSdfDataTable)
+    Private Sub LoadEvtObservationPeriod(ByRef v_DT As RS_SDFDer.dsSDFDer.aaDerEventMngtSdfDataTable)
         Dim i As Integer
         Try
             Dim dRow As DataRow
@@ -251,7 +251,7 @@ Partial Public Class FormDevEvtNUnderlyingSdf
         End Try
     End Sub
 
-    Private Sub LoadCpnObservationPeriod(ByRef v_DT As dsSDFDer.aaDerCouponEventMngtSdfDataTable)
+    Private Sub LoadCpnObservationPeriod(ByRef v_DT As RS_SDFDer.dsSDFDer.aaDerCouponEventMngtSdfDataTable)
         Dim i As Integer
         Try
             Dim dRow As DataRow

@@ -98,6 +98,4 @@ Partial Public Class FormDevEvtNUnderlyingSdf
     Dim DTCpn As RS_SDFDer.dsSDFDer.aaDerCouponEventMngtSdfDataTable
     Dim DTDev As RS_SDFDer.dsSDFDer.aaDerSecurityPdfDataTable
 
-    Private sDerType As String
-
 End Class

@@ -1,5 +1,5 @@
 Imports DevExpress.XtraGauges.Core.Model
-Imports ObreRo.FendarenServiceRef
+Imports FendarenServiceRef
 Imports System.ComponentModel
 Imports System.Net.Mail
 Imports System.Security.Cryptography

@@ -21,6 +21,7 @@ Public Class FormExportByPrincipal
     Private principalParamName, ProductParamName, ManagerParamName, COIDParamName, UserParamName, ConsolidateParamName As String
     Private isParamAccountCode As Boolean
     Private _reportId As String
+    Private _reportDocument As ReportDocument
 
     Private emailAttachmentPassworPrefix As String
     Private sBody As String

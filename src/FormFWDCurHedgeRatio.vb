@@ -250,7 +250,7 @@ Public Class FormFWDCurHedgeRatio
             For i As Integer = 0 To DTHedgeRatio.Rows.Count - 1
                 Missingcurr = Missingcurr & "'" & Replace(DTHedgeRatio(i).HedgeCurrency, "'", "''") & "',"
             Next
-            Missingcurr = Left(Missingcurr, Len(Missingcurr) - 1) & ")"
+            Missingcurr = Microsoft.VisualBasic.Left(Missingcurr, Len(Missingcurr) - 1) & ")"
         Else
             Missingcurr = "('')"
         End If

@@ -518,4 +518,567 @@ Partial Class FormFundAMLA
         CmbAnnualIncome.Size = New System.Drawing.Size(199, 22)
         CmbAnnualIncome.TabIndex = 14
     End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart3()
+        '
+        'LabelMaritalStatus
+        '
+        Me.LabelMaritalStatus.Location = New System.Drawing.Point(9, 148)
+        Me.LabelMaritalStatus.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelMaritalStatus.Name = "LabelMaritalStatus"
+        Me.LabelMaritalStatus.Size = New System.Drawing.Size(84, 16)
+        Me.LabelMaritalStatus.TabIndex = 40
+        Me.LabelMaritalStatus.Text = "Marital Status:"
+        '
+        'CmbMaritalStatus
+        '
+        Me.CmbMaritalStatus.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbMaritalStatus.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbMaritalStatus.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CmbMaritalStatus.Properties.Items.AddRange(New Object() {"Single", "Married", "Others"})
+        Me.CmbMaritalStatus.Location = New System.Drawing.Point(144, 145)
+        Me.CmbMaritalStatus.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CmbMaritalStatus.Name = "CmbMaritalStatus"
+        Me.CmbMaritalStatus.Size = New System.Drawing.Size(150, 22)
+        Me.CmbMaritalStatus.TabIndex = 41
+        '
+        'LabelDOB
+        '
+        Me.LabelDOB.Location = New System.Drawing.Point(9, 174)
+        Me.LabelDOB.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelDOB.Name = "LabelDOB"
+        Me.LabelDOB.Size = New System.Drawing.Size(78, 16)
+        Me.LabelDOB.TabIndex = 42
+        Me.LabelDOB.Text = "Date Of Birth:"
+        '
+        'dtDOB
+        '
+        Me.dtDOB.EditValue = Nothing
+        Me.dtDOB.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.dtDOB.Properties.Appearance.Options.UseBackColor = True
+        Me.dtDOB.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.dtDOB.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.dtDOB.Location = New System.Drawing.Point(144, 171)
+        Me.dtDOB.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.dtDOB.Name = "dtDOB"
+        Me.dtDOB.Size = New System.Drawing.Size(150, 22)
+        Me.dtDOB.TabIndex = 43
+        '
+        'LabelICPassport
+        '
+        Me.LabelICPassport.Location = New System.Drawing.Point(310, 67)
+        Me.LabelICPassport.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelICPassport.Name = "LabelICPassport"
+        Me.LabelICPassport.Size = New System.Drawing.Size(128, 16)
+        Me.LabelICPassport.TabIndex = 44
+        Me.LabelICPassport.Text = "IC / Passport Number:"
+        '
+        'TxtICNumber
+        '
+        Me.TxtICNumber.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtICNumber.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtICNumber.Properties.MaxLength = 15
+        Me.TxtICNumber.Location = New System.Drawing.Point(451, 64)
+        Me.TxtICNumber.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtICNumber.Name = "TxtICNumber"
+        Me.TxtICNumber.Size = New System.Drawing.Size(176, 22)
+        Me.TxtICNumber.TabIndex = 45
+        '
+        'LabelRace
+        '
+        Me.LabelRace.Location = New System.Drawing.Point(310, 94)
+        Me.LabelRace.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelRace.Name = "LabelRace"
+        Me.LabelRace.Size = New System.Drawing.Size(33, 16)
+        Me.LabelRace.TabIndex = 46
+        Me.LabelRace.Text = "Race:"
+        '
+        'CmbRace
+        '
+        Me.CmbRace.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbRace.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbRace.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CmbRace.Properties.Items.AddRange(New Object() {"Malay", "Chinese", "Indian", "Others"})
+        Me.CmbRace.Location = New System.Drawing.Point(451, 91)
+        Me.CmbRace.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CmbRace.Name = "CmbRace"
+        Me.CmbRace.Size = New System.Drawing.Size(176, 22)
+        Me.CmbRace.TabIndex = 47
+        '
+        'LblNationality
+        '
+        Me.LblNationality.Location = New System.Drawing.Point(310, 121)
+        Me.LblNationality.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LblNationality.Name = "LblNationality"
+        Me.LblNationality.Size = New System.Drawing.Size(64, 16)
+        Me.LblNationality.TabIndex = 48
+        Me.LblNationality.Text = "Nationality:"
+        '
+        'CMBNationality
+        '
+        Me.CMBNationality.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CMBNationality.Properties.Appearance.Options.UseBackColor = True
+        Me.CMBNationality.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CMBNationality.Properties.Items.AddRange(New Object() {"Malaysia, Bumiputera", "Malaysian, Non Bumiputera", "Others"})
+        Me.CMBNationality.Location = New System.Drawing.Point(451, 118)
+        Me.CMBNationality.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CMBNationality.Name = "CMBNationality"
+        Me.CMBNationality.Size = New System.Drawing.Size(176, 22)
+        Me.CMBNationality.TabIndex = 49
+        '
+        'LabelReligion
+        '
+        Me.LabelReligion.Location = New System.Drawing.Point(310, 148)
+        Me.LabelReligion.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelReligion.Name = "LabelReligion"
+        Me.LabelReligion.Size = New System.Drawing.Size(50, 16)
+        Me.LabelReligion.TabIndex = 50
+        Me.LabelReligion.Text = "Religion:"
+        '
+        'CmbReligion
+        '
+        Me.CmbReligion.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbReligion.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbReligion.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CmbReligion.Properties.Items.AddRange(New Object() {"Islam", "Buddhist", "Christian", "Hindu", "Others"})
+        Me.CmbReligion.Location = New System.Drawing.Point(451, 145)
+        Me.CmbReligion.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CmbReligion.Name = "CmbReligion"
+        Me.CmbReligion.Size = New System.Drawing.Size(176, 22)
+        Me.CmbReligion.TabIndex = 51
+        '
+        'LabelOccupation
+        '
+        Me.LabelOccupation.Location = New System.Drawing.Point(310, 174)
+        Me.LabelOccupation.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelOccupation.Name = "LabelOccupation"
+        Me.LabelOccupation.Size = New System.Drawing.Size(68, 16)
+        Me.LabelOccupation.TabIndex = 52
+        Me.LabelOccupation.Text = "Occupation:"
+        '
+        'CboOccupation
+        '
+        Me.CboOccupation.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CboOccupation.Properties.Appearance.Options.UseBackColor = True
+        Me.CboOccupation.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CboOccupation.Properties.Items.AddRange(New Object() {"Student", "Clerical", "Executive", "Managerial", "Sr Management", "Director", "Businessman", "Housewife", "Pensioner", "Professional", "Others"})
+        Me.CboOccupation.Location = New System.Drawing.Point(451, 171)
+        Me.CboOccupation.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CboOccupation.Name = "CboOccupation"
+        Me.CboOccupation.Size = New System.Drawing.Size(176, 22)
+        Me.CboOccupation.TabIndex = 53
+        '
+        'LabelControlIncomeTax
+        '
+        Me.LabelControlIncomeTax.Location = New System.Drawing.Point(310, 201)
+        Me.LabelControlIncomeTax.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelControlIncomeTax.Name = "LabelControlIncomeTax"
+        Me.LabelControlIncomeTax.Size = New System.Drawing.Size(121, 16)
+        Me.LabelControlIncomeTax.TabIndex = 54
+        Me.LabelControlIncomeTax.Text = "Income Tax Number:"
+        '
+        'TxtIncomeTax
+        '
+        Me.TxtIncomeTax.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtIncomeTax.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtIncomeTax.Location = New System.Drawing.Point(451, 198)
+        Me.TxtIncomeTax.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtIncomeTax.Name = "TxtIncomeTax"
+        Me.TxtIncomeTax.Size = New System.Drawing.Size(176, 22)
+        Me.TxtIncomeTax.TabIndex = 55
+        '
+        'LabelTel
+        '
+        Me.LabelTel.Location = New System.Drawing.Point(661, 67)
+        Me.LabelTel.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelTel.Name = "LabelTel"
+        Me.LabelTel.Size = New System.Drawing.Size(23, 16)
+        Me.LabelTel.TabIndex = 56
+        Me.LabelTel.Text = "Tel:"
+        '
+        'TxtTel
+        '
+        Me.TxtTel.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtTel.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtTel.Properties.MaxLength = 15
+        Me.TxtTel.Location = New System.Drawing.Point(802, 64)
+        Me.TxtTel.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtTel.Name = "TxtTel"
+        Me.TxtTel.Size = New System.Drawing.Size(199, 22)
+        Me.TxtTel.TabIndex = 57
+        '
+        'LabelMobile
+        '
+        Me.LabelMobile.Location = New System.Drawing.Point(661, 94)
+        Me.LabelMobile.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelMobile.Name = "LabelMobile"
+        Me.LabelMobile.Size = New System.Drawing.Size(42, 16)
+        Me.LabelMobile.TabIndex = 58
+        Me.LabelMobile.Text = "Mobile:"
+        '
+        'TxtMobile
+        '
+        Me.TxtMobile.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtMobile.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtMobile.Properties.MaxLength = 15
+        Me.TxtMobile.Location = New System.Drawing.Point(802, 91)
+        Me.TxtMobile.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtMobile.Name = "TxtMobile"
+        Me.TxtMobile.Size = New System.Drawing.Size(199, 22)
+        Me.TxtMobile.TabIndex = 59
+        '
+        'LabelEmail
+        '
+        Me.LabelEmail.Location = New System.Drawing.Point(661, 148)
+        Me.LabelEmail.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelEmail.Name = "LabelEmail"
+        Me.LabelEmail.Size = New System.Drawing.Size(36, 16)
+        Me.LabelEmail.TabIndex = 60
+        Me.LabelEmail.Text = "Email:"
+        '
+        'TxtEmail
+        '
+        Me.TxtEmail.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtEmail.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtEmail.Properties.MaxLength = 50
+        Me.TxtEmail.Location = New System.Drawing.Point(802, 145)
+        Me.TxtEmail.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtEmail.Name = "TxtEmail"
+        Me.TxtEmail.Size = New System.Drawing.Size(199, 22)
+        Me.TxtEmail.TabIndex = 61
+        '
+        'LabelIdentifierNumber
+        '
+        Me.LabelIdentifierNumber.Location = New System.Drawing.Point(661, 201)
+        Me.LabelIdentifierNumber.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelIdentifierNumber.Name = "LabelIdentifierNumber"
+        Me.LabelIdentifierNumber.Size = New System.Drawing.Size(130, 16)
+        Me.LabelIdentifierNumber.TabIndex = 62
+        Me.LabelIdentifierNumber.Text = "2nd Identifier Number:"
+        '
+        'Txt2ndIdentifier
+        '
+        Me.Txt2ndIdentifier.Properties.MaxLength = 15
+        Me.Txt2ndIdentifier.Location = New System.Drawing.Point(802, 198)
+        Me.Txt2ndIdentifier.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Txt2ndIdentifier.Name = "Txt2ndIdentifier"
+        Me.Txt2ndIdentifier.Size = New System.Drawing.Size(199, 22)
+        Me.Txt2ndIdentifier.TabIndex = 63
+        '
+        'LabelAnnualInc
+        '
+        Me.LabelAnnualInc.Location = New System.Drawing.Point(661, 40)
+        Me.LabelAnnualInc.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelAnnualInc.Name = "LabelAnnualInc"
+        Me.LabelAnnualInc.Size = New System.Drawing.Size(90, 16)
+        Me.LabelAnnualInc.TabIndex = 64
+        Me.LabelAnnualInc.Text = "Annual Income:"
+        '
+        'XtraScrollableControl1
+        '
+        Me.XtraScrollableControl1.Location = New System.Drawing.Point(5, 537)
+        Me.XtraScrollableControl1.Name = "XtraScrollableControl1"
+        Me.XtraScrollableControl1.Size = New System.Drawing.Size(1019, 223)
+        Me.XtraScrollableControl1.TabIndex = 115
+        '
+        'PgCorporate
+        '
+        Me.PgCorporate.Controls.Add(Me.GroupControl2)
+        Me.PgCorporate.Controls.Add(Me.PanelControl2)
+        Me.PgCorporate.DescriptionText = ""
+        Me.PgCorporate.Name = "PgCorporate"
+        Me.PgCorporate.Size = New System.Drawing.Size(1030, 771)
+        Me.PgCorporate.Text = "Corporate Details"
+        '
+        'GroupControl2
+        '
+        Me.GroupControl2.Controls.Add(Me.LabelCorporateName)
+        Me.GroupControl2.Controls.Add(Me.TxtCorporateName)
+        Me.GroupControl2.Controls.Add(Me.LabelCompRegNo)
+        Me.GroupControl2.Controls.Add(Me.TxtCompanyRegNo)
+        Me.GroupControl2.Controls.Add(Me.LabelDepartment)
+        Me.GroupControl2.Controls.Add(Me.TxtDepartment)
+        Me.GroupControl2.Controls.Add(Me.LabelNatureOfBusiness)
+        Me.GroupControl2.Controls.Add(Me.CmbEntityType)
+        Me.GroupControl2.Controls.Add(Me.LabelInceptionDate)
+        Me.GroupControl2.Controls.Add(Me.DtpInceptionDate)
+        Me.GroupControl2.Controls.Add(Me.LabelStatus)
+        Me.GroupControl2.Controls.Add(Me.CmbCorpStatus)
+        Me.GroupControl2.Controls.Add(Me.LabelIncome)
+        Me.GroupControl2.Controls.Add(Me.CmbCorpIncomeSource)
+        Me.GroupControl2.Controls.Add(Me.LabelControl39)
+        Me.GroupControl2.Controls.Add(Me.CmbTaxDeclareCPR)
+        Me.GroupControl2.Controls.Add(Me.BtnDeleteCPR)
+        Me.GroupControl2.Controls.Add(Me.BtnSearchCPR)
+        Me.GroupControl2.Controls.Add(Me.GridControl3)
+        Me.GroupControl2.Location = New System.Drawing.Point(3, 3)
+        Me.GroupControl2.Name = "GroupControl2"
+        Me.GroupControl2.Size = New System.Drawing.Size(1024, 716)
+        Me.GroupControl2.TabIndex = 103
+        Me.GroupControl2.Text = "Corporate"
+        '
+        'LabelCorporateName
+        '
+        Me.LabelCorporateName.Location = New System.Drawing.Point(9, 38)
+        Me.LabelCorporateName.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelCorporateName.Name = "LabelCorporateName"
+        Me.LabelCorporateName.Size = New System.Drawing.Size(98, 16)
+        Me.LabelCorporateName.TabIndex = 1
+        Me.LabelCorporateName.Text = "Corporate Name:"
+        '
+        'TxtCorporateName
+        '
+        Me.TxtCorporateName.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtCorporateName.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtCorporateName.Properties.MaxLength = 50
+        Me.TxtCorporateName.Location = New System.Drawing.Point(144, 35)
+        Me.TxtCorporateName.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtCorporateName.Name = "TxtCorporateName"
+        Me.TxtCorporateName.Size = New System.Drawing.Size(150, 22)
+        Me.TxtCorporateName.TabIndex = 2
+        '
+        'LabelCompRegNo
+        '
+        Me.LabelCompRegNo.Location = New System.Drawing.Point(9, 65)
+        Me.LabelCompRegNo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelCompRegNo.Name = "LabelCompRegNo"
+        Me.LabelCompRegNo.Size = New System.Drawing.Size(102, 16)
+        Me.LabelCompRegNo.TabIndex = 3
+        Me.LabelCompRegNo.Text = "Company Reg No:"
+        '
+        'TxtCompanyRegNo
+        '
+        Me.TxtCompanyRegNo.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtCompanyRegNo.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtCompanyRegNo.Properties.MaxLength = 50
+        Me.TxtCompanyRegNo.Location = New System.Drawing.Point(144, 62)
+        Me.TxtCompanyRegNo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtCompanyRegNo.Name = "TxtCompanyRegNo"
+        Me.TxtCompanyRegNo.Size = New System.Drawing.Size(150, 22)
+        Me.TxtCompanyRegNo.TabIndex = 4
+        '
+        'LabelDepartment
+        '
+        Me.LabelDepartment.Location = New System.Drawing.Point(9, 92)
+        Me.LabelDepartment.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelDepartment.Name = "LabelDepartment"
+        Me.LabelDepartment.Size = New System.Drawing.Size(70, 16)
+        Me.LabelDepartment.TabIndex = 5
+        Me.LabelDepartment.Text = "Department:"
+        '
+        'TxtDepartment
+        '
+        Me.TxtDepartment.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.TxtDepartment.Properties.Appearance.Options.UseBackColor = True
+        Me.TxtDepartment.Properties.MaxLength = 50
+        Me.TxtDepartment.Location = New System.Drawing.Point(144, 89)
+        Me.TxtDepartment.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TxtDepartment.Name = "TxtDepartment"
+        Me.TxtDepartment.Size = New System.Drawing.Size(150, 22)
+        Me.TxtDepartment.TabIndex = 6
+        '
+        'LabelNatureOfBusiness
+        '
+        Me.LabelNatureOfBusiness.Location = New System.Drawing.Point(310, 38)
+        Me.LabelNatureOfBusiness.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelNatureOfBusiness.Name = "LabelNatureOfBusiness"
+        Me.LabelNatureOfBusiness.Size = New System.Drawing.Size(114, 16)
+        Me.LabelNatureOfBusiness.TabIndex = 7
+        Me.LabelNatureOfBusiness.Text = "Nature Of Business:"
+        '
+        'CmbEntityType
+        '
+        Me.CmbEntityType.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbEntityType.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbEntityType.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CmbEntityType.Properties.Items.AddRange(New Object() {"Active NFE", "Passive NFE", "Financial Institution"})
+        Me.CmbEntityType.Location = New System.Drawing.Point(451, 35)
+        Me.CmbEntityType.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CmbEntityType.Name = "CmbEntityType"
+        Me.CmbEntityType.Size = New System.Drawing.Size(176, 22)
+        Me.CmbEntityType.TabIndex = 8
+        '
+        'LabelInceptionDate
+        '
+        Me.LabelInceptionDate.Location = New System.Drawing.Point(310, 65)
+        Me.LabelInceptionDate.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelInceptionDate.Name = "LabelInceptionDate"
+        Me.LabelInceptionDate.Size = New System.Drawing.Size(106, 16)
+        Me.LabelInceptionDate.TabIndex = 9
+        Me.LabelInceptionDate.Text = "Date Of Inception:"
+        '
+        'DtpInceptionDate
+        '
+        Me.DtpInceptionDate.EditValue = Nothing
+        Me.DtpInceptionDate.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.DtpInceptionDate.Properties.Appearance.Options.UseBackColor = True
+        Me.DtpInceptionDate.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.DtpInceptionDate.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.DtpInceptionDate.Location = New System.Drawing.Point(451, 62)
+        Me.DtpInceptionDate.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DtpInceptionDate.Name = "DtpInceptionDate"
+        Me.DtpInceptionDate.Size = New System.Drawing.Size(176, 22)
+        Me.DtpInceptionDate.TabIndex = 10
+        '
+        'LabelStatus
+        '
+        Me.LabelStatus.Location = New System.Drawing.Point(310, 92)
+        Me.LabelStatus.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelStatus.Name = "LabelStatus"
+        Me.LabelStatus.Size = New System.Drawing.Size(40, 16)
+        Me.LabelStatus.TabIndex = 11
+        Me.LabelStatus.Text = "Status:"
+        '
+        'CmbCorpStatus
+        '
+        Me.CmbCorpStatus.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbCorpStatus.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbCorpStatus.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CmbCorpStatus.Properties.Items.AddRange(New Object() {"Listed", "Unlisted", "Government", "Others"})
+        Me.CmbCorpStatus.Location = New System.Drawing.Point(451, 89)
+        Me.CmbCorpStatus.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CmbCorpStatus.Name = "CmbCorpStatus"
+        Me.CmbCorpStatus.Size = New System.Drawing.Size(176, 22)
+        Me.CmbCorpStatus.TabIndex = 12
+        '
+        'LabelIncome
+        '
+        Me.LabelIncome.Location = New System.Drawing.Point(661, 38)
+        Me.LabelIncome.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelIncome.Name = "LabelIncome"
+        Me.LabelIncome.Size = New System.Drawing.Size(106, 16)
+        Me.LabelIncome.TabIndex = 13
+        Me.LabelIncome.Text = "Source of Income:"
+        '
+        'CmbCorpIncomeSource
+        '
+        Me.CmbCorpIncomeSource.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbCorpIncomeSource.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbCorpIncomeSource.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CmbCorpIncomeSource.Properties.Items.AddRange(New Object() {"Business", "Investment", "Employment", "Savings", "Inheritance", "Others"})
+        Me.CmbCorpIncomeSource.Location = New System.Drawing.Point(802, 35)
+        Me.CmbCorpIncomeSource.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CmbCorpIncomeSource.Name = "CmbCorpIncomeSource"
+        Me.CmbCorpIncomeSource.Size = New System.Drawing.Size(199, 22)
+        Me.CmbCorpIncomeSource.TabIndex = 14
+        '
+        'LabelControl39
+        '
+        Me.LabelControl39.Location = New System.Drawing.Point(19, 179)
+        Me.LabelControl39.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LabelControl39.Name = "LabelControl39"
+        Me.LabelControl39.Size = New System.Drawing.Size(73, 16)
+        Me.LabelControl39.TabIndex = 114
+        Me.LabelControl39.Text = "Tax Declare:"
+        '
+        'CmbTaxDeclareCPR
+        '
+        Me.CmbTaxDeclareCPR.Location = New System.Drawing.Point(160, 176)
+        Me.CmbTaxDeclareCPR.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.CmbTaxDeclareCPR.Name = "CmbTaxDeclareCPR"
+        Me.CmbTaxDeclareCPR.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.CmbTaxDeclareCPR.Properties.Appearance.Options.UseBackColor = True
+        Me.CmbTaxDeclareCPR.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.CmbTaxDeclareCPR.Properties.Items.AddRange(New Object() {"Tax resident of Malaysia and do not have tax residency with other countries", "Tax resident of Malaysia and have tax residency with other countries", "Not tax resident of Malaysia and do not have tax residency with other countries", "Not tax resident of Malaysia and have tax residency with other countries"})
+        Me.CmbTaxDeclareCPR.Size = New System.Drawing.Size(351, 22)
+        Me.CmbTaxDeclareCPR.TabIndex = 115
+        '
+        'BtnDeleteCPR
+        '
+        Me.BtnDeleteCPR.AccessibleRole = System.Windows.Forms.AccessibleRole.None
+        Me.BtnDeleteCPR.ImageOptions.Image = My.Resources.Resources.Fendaren_Delete
+        Me.BtnDeleteCPR.Location = New System.Drawing.Point(802, 179)
+        Me.BtnDeleteCPR.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BtnDeleteCPR.Name = "BtnDeleteCPR"
+        Me.BtnDeleteCPR.Size = New System.Drawing.Size(104, 51)
+        Me.BtnDeleteCPR.TabIndex = 113
+        Me.BtnDeleteCPR.Text = "Delete"
+        '
+        'BtnSearchCPR
+        '
+        Me.BtnSearchCPR.AccessibleRole = System.Windows.Forms.AccessibleRole.None
+        Me.BtnSearchCPR.ImageOptions.Image = My.Resources.Resources.Fendaren_Search
+        Me.BtnSearchCPR.Location = New System.Drawing.Point(912, 179)
+        Me.BtnSearchCPR.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BtnSearchCPR.Name = "BtnSearchCPR"
+        Me.BtnSearchCPR.Size = New System.Drawing.Size(110, 51)
+        Me.BtnSearchCPR.TabIndex = 112
+        Me.BtnSearchCPR.Text = "Search"
+        '
+        'GridControl3
+        '
+        Me.GridControl3.Location = New System.Drawing.Point(3, 237)
+        Me.GridControl3.MainView = Me.GridView3
+        Me.GridControl3.Name = "GridControl3"
+        Me.GridControl3.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.cmbReasonCPR})
+        Me.GridControl3.Size = New System.Drawing.Size(1019, 470)
+        Me.GridControl3.TabIndex = 111
+        Me.GridControl3.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView3})
+        '
+        'GridView3
+        '
+        Me.GridView3.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.gcprClientCode, Me.gcprControlPersonCode, Me.gcprCountry, Me.gcprTIN, Me.gcprReason, Me.gcprReasonDetails})
+        Me.GridView3.GridControl = Me.GridControl3
+        Me.GridView3.Name = "GridView3"
+        '
+        'gcprClientCode
+        '
+        Me.gcprClientCode.Caption = "ClientCode"
+        Me.gcprClientCode.FieldName = "qClientCode"
+        Me.gcprClientCode.Name = "gcprClientCode"
+        Me.gcprClientCode.Visible = True
+        Me.gcprClientCode.VisibleIndex = 0
+        '
+        'gcprControlPersonCode
+        '
+        Me.gcprControlPersonCode.Caption = "ControlPersonCode"
+        Me.gcprControlPersonCode.FieldName = "qControlPersonCode"
+        Me.gcprControlPersonCode.Name = "gcprControlPersonCode"
+        Me.gcprControlPersonCode.Visible = True
+        Me.gcprControlPersonCode.VisibleIndex = 1
+        '
+        'gcprCountry
+        '
+        Me.gcprCountry.Caption = "Country"
+        Me.gcprCountry.FieldName = "qCountryID"
+        Me.gcprCountry.Name = "gcprCountry"
+        Me.gcprCountry.Visible = True
+        Me.gcprCountry.VisibleIndex = 2
+        '
+        'gcprTIN
+        '
+        Me.gcprTIN.Caption = "TIN"
+        Me.gcprTIN.FieldName = "TIN"
+        Me.gcprTIN.Name = "gcprTIN"
+        Me.gcprTIN.Visible = True
+        Me.gcprTIN.VisibleIndex = 3
+        '
+        'gcprReason
+        '
+        Me.gcprReason.Caption = "Reason"
+        Me.gcprReason.ColumnEdit = Me.cmbReasonCPR
+        Me.gcprReason.FieldName = "Reason"
+        Me.gcprReason.Name = "gcprReason"
+        Me.gcprReason.Visible = True
+        Me.gcprReason.VisibleIndex = 4
+        '
+        'cmbReasonCPR
+        '
+        Me.cmbReasonCPR.AutoHeight = False
+        Me.cmbReasonCPR.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.cmbReasonCPR.Name = "cmbReasonCPR"
+        Me.cmbReasonCPR.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
+        '
+        'gcprReasonDetails
+        '
+        Me.gcprReasonDetails.Caption = "ReasonDetails"
+        Me.gcprReasonDetails.FieldName = "ReasonDetails"
+        Me.gcprReasonDetails.Name = "gcprReasonDetails"
+        Me.gcprReasonDetails.Visible = True
+        Me.gcprReasonDetails.VisibleIndex = 5
+    End Sub
 End Class

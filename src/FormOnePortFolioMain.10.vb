@@ -12,7 +12,6 @@ Imports System.Runtime.CompilerServices
 Partial Public Class FormOnePortFolioMain
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Public Delegate Sub SetEnable(Value As Boolean)
     Public Delegate Sub SetFetchNotification()
 
 #Region "Event Handling"
@@ -27,7 +26,7 @@ Partial Public Class FormOnePortFolioMain
         Try
             Dim uc As New UcRPDEVEventMngt
             ' Flag is set before AddUC, so it is already in place when the control is handed over.
-            uc.Flag = True
+            uc.set_Flag(True)
 
             FormRadarPortFolioMain.AddUC(uc, "Derivative Event View")
         Catch ex As Exception

@@ -477,7 +477,7 @@ Partial Public Class FormOnePortFolioMain
             Dim oUc As New UcRBBondTransaction
             ' Flag is set to False before the control is handed to AddUC, so the value is in place
             ' before the control is hosted. Keep this assignment ahead of the AddUC call.
-            oUc.Flag = False
+            oUc.set_Flag(False)
             FormRadarPortFolioMain.AddUC(oUc, "Bond Deal Entry")
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then

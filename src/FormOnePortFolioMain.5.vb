@@ -35,7 +35,7 @@ Partial Public Class FormOnePortFolioMain
     ''' </summary>
     Private Sub BtnRSBLPosTrn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRSBLPosTrn.ItemClick
         Try
-            Dim UCRRpt As Fendaren.Radar.PortFolio.Client.Version11.UCRRReportPreview = New Fendaren.Radar.PortFolio.Client.Version11.UCRRReportPreview()
+            Dim UCRRpt As UCRRReportPreview = New UCRRReportPreview()
             With UCRRpt
                 Try
                     ' The report ID must be set before SetParameter, because SetParameter is the
@@ -145,7 +145,7 @@ Partial Public Class FormOnePortFolioMain
         Try
             ' The control is qualified with FormOnePortFolio, unlike the other screens here, so
             ' that type is resolved from that namespace.
-            Dim UC As New FormOnePortFolio.UCComplianceBreach
+            Dim UC As New UCComplianceBreach
             FormRadarPortFolioMain.AddUC(UC, "Breach Approval")
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -355,7 +355,7 @@ Partial Public Class FormOnePortFolioMain
             Dim UC As New UcRBBondTransaction
             ' Flag is set before AddUC, so it is already in place when the control is handed to
             ' the main window.
-            UC.Flag = True
+            UC.set_Flag(True)
 
             FormRadarPortFolioMain.AddUC(UC, "Bond Transaction Screen")
 

@@ -277,7 +277,7 @@ Partial Public Class FormOnePortFolioMain
             Dim uc As New UcRBBondTransaction
             ' Flag is set before AddUC, so it is already True when the control is handed to the
             ' main window.
-            uc.Flag = True
+            uc.set_Flag(True)
             FormRadarPortFolioMain.AddUC(uc, "Bond Transaction Screen")
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then

@@ -32,6 +32,7 @@ Public Class FormRAAMLBreachAction
         ' Add any initialization after the InitializeComponent() call.
         AddHandler cmbActionTaken.ButtonPressed, AddressOf CmbControl_ButtonPressed
         AddHandler cmbActionTaken.ProcessNewValue, AddressOf CmbControl_ProcessNewValue
+        AddHandler cmbActionTaken.Spin, AddressOf CmbControl_Spin
 
         ' This must be set before any grid double-click, since it drives which buttons that
         ' handler enables.
@@ -41,7 +42,7 @@ Public Class FormRAAMLBreachAction
         InitRoles()
 
         Dim dtBreach As New dsSDFCompliance.AML_BreachActionDataTable
-        dtBreach = UtilityService.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(BreachSerialCode)
+        dtBreach = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(BreachSerialCode)
 
         If dtBreach.Rows.Count = 0 Then
             MessageBox.Show(MYLanguage.Str_NoBreachData, MYLanguage.Str_NoRecord, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -132,7 +133,7 @@ Public Class FormRAAMLBreachAction
     Public Sub FillGroupControl(ByVal v_BreachSerialCode As String, ByVal v_ResolutionNumber As String)
         Try
             Dim dtBreach As New dsSDFCompliance.AML_BreachActionDataTable
-            dtBreach = UtilityService.SDFComplianceService.GetAMLBreachActionByBreachSerialCodeNResNumber(v_BreachSerialCode, v_ResolutionNumber)
+            dtBreach = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCodeNResNumber(v_BreachSerialCode, v_ResolutionNumber)
 
             If dtBreach.Rows.Count > 0 Then
                 txtBreachSerialCode.Text = dtBreach.Rows(0)("BreachSerialCode").ToString()
@@ -148,7 +149,7 @@ Public Class FormRAAMLBreachAction
                 ' This ID is kept for the save, which links new attachments to it and reloads them
                 ' by it.
                 v_qActionId = dtBreach(0).qActionID
-                attachment_DT = UtilityService.SDFComplianceService.GetAMLBreachAttachmentsByQActionId(v_qActionId)
+                attachment_DT = FendarenServices.SDFComplianceService.GetAMLBreachAttachmentsByQActionId(v_qActionId)
                 btnUploadDocument.Text = "Attachments (" & attachment_DT.Rows.Count.ToString() & ")"
             End If
         Catch ex As Exception
@@ -179,7 +180,7 @@ Public Class FormRAAMLBreachAction
             Dim dtBreach As New dsSDFCompliance.AML_BreachActionDataTable
             ' This relies on txtBreachSerialCode having been filled by FillGroupControl after a
             ' double-click. BtnNewRes is enabled only on that path.
-            dtBreach = UtilityService.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(txtBreachSerialCode.EditValue.ToString)
+            dtBreach = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(txtBreachSerialCode.EditValue.ToString)
             ' The next number is the current maximum plus one. For example, existing resolutions
             ' 1, 2 and 3 give 4, and a breach with no rows gives 1.
             txtResolutionNumber.EditValue = GetMaxResolutionNumber(dtBreach) + 1
@@ -276,7 +277,7 @@ Public Class FormRAAMLBreachAction
                     ' (BreachScore, CustomerID, ClientName, qBreachCode and the historical
                     ' ArchiveDate) are copied from the first of them, so at least one resolution
                     ' must already exist.
-                    dtAll = UtilityService.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(txtBreachSerialCode.EditValue.ToString)
+                    dtAll = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(txtBreachSerialCode.EditValue.ToString)
 
                     Dim dtNew As dsSDFCompliance.AML_BreachActionRow = dtAll.NewRow()
 
@@ -308,13 +309,13 @@ Public Class FormRAAMLBreachAction
                     dtNew.qBreachCode = dtAll(0).qBreachCode
 
                     dtAll.Rows.Add(dtNew)
-                    UtilityService.SDFComplianceService.UpdateAMLBreachAction(dtAll)
+                    FendarenServices.SDFComplianceService.UpdateAMLBreachAction(dtAll)
 
                     Dim dtLatest As New dsSDFCompliance.AML_BreachActionDataTable
                     ' The saved row is read back by serial code and resolution number to get its
                     ' qActionID. The pending attachments are linked to the new resolution through
                     ' that ID.
-                    dtLatest = UtilityService.SDFComplianceService.GetAMLBreachActionByBreachSerialCodeNResNumber(dtNew.BreachSerialCode, dtNew.ResolutionNumber)
+                    dtLatest = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCodeNResNumber(dtNew.BreachSerialCode, dtNew.ResolutionNumber)
                     v_qActionId = dtLatest(0).qActionID
 
                     ' Only rows that are not deleted and have no qActionId yet are stamped.
@@ -326,20 +327,20 @@ Public Class FormRAAMLBreachAction
                         End If
                     Next
 
-                    UtilityService.SDFComplianceService.UpdateAMLBreachAttachments(attachment_DTNewResolution)
+                    FendarenServices.SDFComplianceService.UpdateAMLBreachAttachments(attachment_DTNewResolution)
 
                     MessageBox.Show("New Resolution has been created successfully.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     ' The attachments are reloaded from storage after the save, so the button
                     ' count shows only saved rows.
-                    attachment_DTNewResolution = UtilityService.SDFComplianceService.GetAMLBreachAttachmentsByQActionId(v_qActionId)
+                    attachment_DTNewResolution = FendarenServices.SDFComplianceService.GetAMLBreachAttachmentsByQActionId(v_qActionId)
                     btnUploadDocument.Text = "Attachments (" & attachment_DTNewResolution.Rows.Count().ToString() & ")"
                 Else
                     Dim dtNew As New dsSDFCompliance.AML_BreachActionDataTable
                     ' The row is located again by the values shown in the form. When nothing
                     ' matches, the resolution is left untouched but the attachments below are
                     ' still saved.
-                    dtNew = UtilityService.SDFComplianceService.GetAMLBreachActionByBreachSerialCodeNResNumber(txtBreachSerialCode.EditValue.ToString, txtResolutionNumber.EditValue.ToString)
+                    dtNew = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCodeNResNumber(txtBreachSerialCode.EditValue.ToString, txtResolutionNumber.EditValue.ToString)
 
                     If dtNew.Rows.Count > 0 Then
                         dtNew(0).BreachSerialCode = IIf(txtBreachSerialCode.EditValue Is Nothing, "", txtBreachSerialCode.EditValue)
@@ -370,7 +371,7 @@ Public Class FormRAAMLBreachAction
                         dtNew(0).ClientName = dtNew(0).ClientName
                         dtNew(0).qBreachCode = dtNew(0).qBreachCode
 
-                        UtilityService.SDFComplianceService.UpdateAMLBreachAction(dtNew)
+                        FendarenServices.SDFComplianceService.UpdateAMLBreachAction(dtNew)
                     End If
 
                     ' In edit mode, new attachments are linked to the qActionId loaded by the last
@@ -381,11 +382,11 @@ Public Class FormRAAMLBreachAction
                         End If
                     Next
 
-                    UtilityService.SDFComplianceService.UpdateAMLBreachAttachments(attachment_DT)
+                    FendarenServices.SDFComplianceService.UpdateAMLBreachAttachments(attachment_DT)
 
                     MessageBox.Show("Resolution has been updated successfully.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-                    attachment_DT = UtilityService.SDFComplianceService.GetAMLBreachAttachmentsByQActionId(v_qActionId)
+                    attachment_DT = FendarenServices.SDFComplianceService.GetAMLBreachAttachmentsByQActionId(v_qActionId)
                     btnUploadDocument.Text = "Attachments (" & attachment_DT.Rows.Count.ToString() & ")"
                 End If
 
@@ -393,7 +394,7 @@ Public Class FormRAAMLBreachAction
             End Using
 
             ' This runs only after the scope has closed without an exception.
-            gcAMLBreachAction.DataSource = UtilityService.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(txtBreachSerialCode.EditValue.ToString)
+            gcAMLBreachAction.DataSource = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(txtBreachSerialCode.EditValue.ToString)
 
             InitGroupControl()
         Catch ex As Exception

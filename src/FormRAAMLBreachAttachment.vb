@@ -7,7 +7,7 @@ Imports FendarenServiceRef.RS_CALSAVOCompliance.dsCALSAVOCompliance
 
 Public Class FormRAAMLBreachAttachment
 
-    Private _dt As AML_BreachAttachmentsDataTable
+    Private _dt As RS_SDFCompliance.dsSDFCompliance.AML_BreachAttachmentsDataTable
     Private _editMode As Boolean
 
     Public Sub New()
@@ -18,7 +18,7 @@ Public Class FormRAAMLBreachAttachment
         ' Add any initialization after the InitializeComponent() call.
     End Sub
 
-    Public Shared Function ShowAttachmentDialog(ByVal owner As IWin32Window, dt As AML_BreachAttachmentsDataTable, editMode As Boolean) As DialogResult
+    Public Shared Function ShowAttachmentDialog(ByVal owner As IWin32Window, dt As RS_SDFCompliance.dsSDFCompliance.AML_BreachAttachmentsDataTable, editMode As Boolean) As DialogResult
         Using frm As New FormRAAMLBreachAttachment()
             frm.Bind(dt, editMode)
             ' The dialog edits the caller's table in place. Rows added, replaced or deleted stay
@@ -28,7 +28,7 @@ Public Class FormRAAMLBreachAttachment
         End Using
     End Function
 
-    Public Sub Bind(dt As AML_BreachAttachmentsDataTable, editMode As Boolean)
+    Public Sub Bind(dt As RS_SDFCompliance.dsSDFCompliance.AML_BreachAttachmentsDataTable, editMode As Boolean)
         If dt Is Nothing Then Throw New ArgumentNullException(NameOf(dt))
 
         _dt = dt
@@ -124,13 +124,13 @@ Public Class FormRAAMLBreachAttachment
         Dim qActionId As Integer = 0
 
         ' Replace if same qActionId + FileName already exists
-        Dim existing As AML_BreachAttachmentsRow = Nothing
+        Dim existing As RS_SDFCompliance.dsSDFCompliance.AML_BreachAttachmentsRow = Nothing
         Try
             existing = _dt.FindByqActionIdFileName(qActionId, fileName)
         Catch
             ' If the key lookup throws, rows are matched by file name alone, ignoring case and
             ' qActionId. For example, "Report.PDF" replaces an existing "report.pdf".
-            existing = _dt.Cast(Of AML_BreachAttachmentsRow).
+            existing = _dt.Cast(Of RS_SDFCompliance.dsSDFCompliance.AML_BreachAttachmentsRow).
                 FirstOrDefault(Function(r) Not r.IsNull("FileName") AndAlso String.Equals(r.FileName, fileName, StringComparison.OrdinalIgnoreCase))
         End Try
 
@@ -190,7 +190,7 @@ Public Class FormRAAMLBreachAttachment
         End Using
     End Sub
 
-    Private Function TryGetFocusedAttachmentRow() As AML_BreachAttachmentsRow
+    Private Function TryGetFocusedAttachmentRow() As RS_SDFCompliance.dsSDFCompliance.AML_BreachAttachmentsRow
         If _dt Is Nothing OrElse GvAttachments Is Nothing Then Return Nothing
 
         Dim rowHandle = GvAttachments.FocusedRowHandle
@@ -201,7 +201,7 @@ Public Class FormRAAMLBreachAttachment
         Dim drv = TryCast(GvAttachments.GetRow(rowHandle), DataRowView)
         If drv Is Nothing Then Return Nothing
 
-        Return TryCast(drv.Row, AML_BreachAttachmentsRow)
+        Return TryCast(drv.Row, RS_SDFCompliance.dsSDFCompliance.AML_BreachAttachmentsRow)
     End Function
 
 End Class

@@ -35,7 +35,7 @@ Public Class FormRAGAgentLendingTaggingSdf
     End Sub
 
     Private Sub ApplyUIText()
-        Dim currentLanguage As Language = MainMdl.MYLanguage
+        Dim currentLanguage As Class_EN_US = MainMdl.MYLanguage
 
         Me.Text = "Agent/Referral Lending Tagging SDF"
     End Sub

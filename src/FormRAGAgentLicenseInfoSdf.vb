@@ -41,7 +41,7 @@ Public Class FormRAGAgentLicenseInfoSdf
     End Sub
 
     Private Sub ApplyUIText()
-        Dim lng As String = MainMdl.MYLanguage
+        Dim lng As Class_EN_US = MainMdl.MYLanguage
 
         Me.Text = "Agent/Referral License Information SDF"
 

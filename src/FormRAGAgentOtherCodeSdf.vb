@@ -32,7 +32,7 @@ Public Class FormRAGAgentOtherCodeSdf
     End Sub
 
     Private Sub ApplyUIText()
-        Dim lang As FendarenLanguages = MainMdl.MYLanguage
+        Dim lang As Class_EN_US = MainMdl.MYLanguage
 
         Me.Text = "Agent/Referral Other Code Mapping SDF"
     End Sub

@@ -12,6 +12,11 @@ Public Class FormRAGAgentPaymentDetails
     Dim sEventID As String
     Dim dMainScreen_GrossAmtPayable As Nullable(Of Decimal)
 
+    ' Payment flag a caller passes: Client opens one paid transaction by its ID (as UCRAGAgentPayment passes 1).
+    Public Enum EnuCallFrom
+        Client = 1
+    End Enum
+
     ' Constructor to initialize the form with parameters
     Public Sub New(v_sAgentCode As String, v_iPaymentFlag As Integer, v_sPaymentID As String,
                    v_sCurrency As String, v_iExternalFlag As Integer, v_sCommAssetClass As String,

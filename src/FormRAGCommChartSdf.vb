@@ -326,7 +326,7 @@ Public Class FormRAGCommChartSdf
 
     End Sub
 
-    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Try
             Me.Initialise()
         Catch ex As Exception

@@ -314,13 +314,13 @@ Partial Public Class FormRLApplicationSdf
 
                 Select Case .Status
                     Case "P"
-                        Me.picStatus.Image = My.Resources.Riskk_Loan_Review
+                        Me.picStatus.Image = My.Resources.Fendaren_Loan_Review
                     Case "A"
-                        Me.picStatus.Image = My.Resources.Riskk_Loan_Approved
+                        Me.picStatus.Image = My.Resources.Fendaren_Loan_Approved
                     Case "R"
-                        Me.picStatus.Image = My.Resources.Riskk_Loan_Denied
+                        Me.picStatus.Image = My.Resources.Fendaren_Loan_Denied
                     Case Else
-                        Me.picStatus.Image = My.Resources.Riskk_Default
+                        Me.picStatus.Image = My.Resources.Fendaren_Default
                 End Select
 
                 If Strings.Left(.LoanPurpose, 5) = "Other" Then

@@ -4,17 +4,17 @@ Imports DevExpress.XtraEditors.Repository
 Imports System.DirectoryServices
 Imports System.Net.Mail
 Imports System.ComponentModel
-Imports ObreRo.FendarenServiceRef
-Imports ObreRo.FendarenServiceRef.RS_RadarLoan.DSProLonBo
-Imports ObreRo.FendarenServiceRef.RS_RadarLoan
+Imports FendarenServiceRef
+Imports FendarenServiceRef.RS_RadarLoan.DSProLonBo
+Imports FendarenServiceRef.RS_RadarLoan
 Imports DevExpress.XtraPrinting
-Imports ObreRo.SecurityManager
+Imports FendarenServiceRef.SecurityManager
 Imports ObreRo.BaseCollection
-Imports ObreRo.FendarenServiceRef.RS_PoLon.DSPoLon.BoPoLonBorrowerDataTable
-Imports ObreRo.FendarenServiceRef.RS_PoLon.DSPoLon.BoPoLonBorrowerRow
-Imports ObreRo.FendarenServiceRef.RS_Facility.DSFacility
-Imports ObreRo.FendarenServiceRef.RS_Facility
-Imports ObreRo.FendarenServiceRef.RS_ClientInfo
+Imports FendarenServiceRef.RS_PoLon.DSPoLon.BoPoLonBorrowerDataTable
+Imports FendarenServiceRef.RS_PoLon.DSPoLon.BoPoLonBorrowerRow
+Imports FendarenServiceRef.RS_Facility.DSFacility
+Imports FendarenServiceRef.RS_Facility
+Imports FendarenServiceRef.RS_ClientInfo
 
 
 ''' <summary>
@@ -34,7 +34,7 @@ Public Class FormRLBorrowerSdf
     ''' </summary>
     Private sBorrowerCode As String = ""
 
-    Private DTBorrower As New DSProLonBo.BoLonBorrowerSdfDataTable
+    Private DTBorrower As New FendarenServiceRef.RS_RadarLoan.DSProLonBo.BoLonBorrowerSdfDataTable
 
 #End Region
 
@@ -135,7 +135,7 @@ Public Class FormRLBorrowerSdf
                 ' edited in place, so the edit branch needs LoadBorrower to have filled exactly
                 ' one row.
                 If m_sBorrowerCode = "" Then
-                    Dim drNewBorrower As BoLonBorrowerSdfRow
+                    Dim drNewBorrower As FendarenServiceRef.RS_RadarLoan.DSProLonBo.BoLonBorrowerSdfRow
                     drNewBorrower = DTBorrower.NewBoLonBorrowerSdfRow
 
                     drNewBorrower.qBorrowerCode = txtBorrowerCode.Text

@@ -88,7 +88,7 @@ Partial Class FormRProExpenses
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = Global.ObreRo.My.Resources.Resources.Riskk_Icon_ProposeDeal
+        Me.PictureBox1.Image = Global.ObreRo.My.Resources.Resources.Fendaren_Icon_ProposeDeal
         Me.PictureBox1.Location = New System.Drawing.Point(23, 9)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(40, 40)
@@ -357,7 +357,7 @@ Partial Class FormRProExpenses
         'BtnSave
         '
         Me.BtnSave.Dock = System.Windows.Forms.DockStyle.Right
-        Me.BtnSave.Image = Global.ObreRo.My.Resources.Resources.Riskk_Save
+        Me.BtnSave.Image = Global.ObreRo.My.Resources.Resources.Fendaren_Save
         Me.BtnSave.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.BtnSave.Location = New System.Drawing.Point(432, 2)
         Me.BtnSave.Name = "BtnSave"

@@ -225,7 +225,7 @@ Public Class FormRRReportCollate
                 For idx As Integer = 0 To v_arRptLoc.Count - 1
                     ' The whole file is read into memory first, so the original can be deleted and
                     ' the protected copy saved under the same name.
-                    Dim document As PdfDocument = PdfReader.Open(v_arRptLoc(idx).ToString, Nothing)
+                    Dim document As PdfDocument = PdfReader.Open(v_arRptLoc(idx).ToString, PdfDocumentOpenMode.Modify)
                     document.SecuritySettings.UserPassword = sPassword
                     System.IO.File.Delete(v_arRptLoc(idx).ToString)
                     document.Save(v_arRptLoc(idx).ToString)

@@ -22,7 +22,7 @@ Public Class FormRSFundWithdrawalList
     Private Sub FillGrid()
         Try
             Dim oTable As New sp_PoolWithdrawalListDataTable
-            oTable = GetFundWithdrawalList()
+            oTable = FendarenServices.RadarStockService.GetFundWithdrawalList()
             GridMain.DataSource = ""
             GridMain.DataSource = oTable
             GridViewMain.BestFitColumns()

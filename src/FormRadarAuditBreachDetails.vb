@@ -40,7 +40,7 @@ Public Class FormRadarAuditBreachDetails
         Try
             LblTitle.Text = MYLanguage.Str_BreachIDColon & m_strBreachID
 
-            Dim dtBreachDetail As New DsProRskMo._FoAAABreachDetailTrnDataTable
+            Dim dtBreachDetail As New RS_LimitEngine.DsProRskMo._FoAAABreachDetailTrnDataTable
 
             dtBreachDetail = FendarenServices.LimitEngineService.GetBreachDetailByBreachID(m_strBreachID)
             ' The grid's currency column binds to StockCCY, which this table lacks, so it is added
@@ -48,7 +48,7 @@ Public Class FormRadarAuditBreachDetails
             If Not dtBreachDetail.Columns.Contains("StockCCY") Then
                 dtBreachDetail.Columns.Add("StockCCY", GetType(String))
             End If
-            For Each dr As DsProRskMo._FoAAABreachDetailTrnRow In dtBreachDetail.Rows
+            For Each dr As RS_LimitEngine.DsProRskMo._FoAAABreachDetailTrnRow In dtBreachDetail.Rows
                 dr("StockCCY") = FendarenServices.UtilityService.GetStockCurrency(dr.qStockCode)
             Next
             ' An empty result leaves the grid with no data source.
@@ -142,7 +142,7 @@ Public Class FormRadarAuditBreachDetails
             strKeyInUserID = ""
             strKeyInUserEmail = ""
 
-            Dim dtBreachApr As New DsProRskMo._FoAAABreachAprTrnDataTable
+            Dim dtBreachApr As New RS_LimitEngine.DsProRskMo._FoAAABreachAprTrnDataTable
             Dim dtProdBreach As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
             Dim dtProdBondBreach As New RS_RadarBond.dsProBndFo.FoBndPositionTrnDataTable
             Dim dtOrderData As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable

@@ -21,6 +21,7 @@ Public Class FormSBLBillingTrans
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        Init()
         AddHandler cmbFundCode.ProcessNewValue, AddressOf comboControl_ProcessNewValue
         AddHandler cmbFundCode.ButtonPressed, AddressOf comboControl_ButtonPressed
 

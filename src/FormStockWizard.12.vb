@@ -387,7 +387,7 @@ Partial Public Class FormStockWizard
     End Sub
 
 
-    Private Sub cmbDerDCICshCp_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbDerDCICshCp_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDerDCICshCp.EditValueChanged
         If Wizard.SelectedPage.Name = "DerP2" Then
             CmbDerCPCode.SetMyValue(cmbDerDCICshCp.EditValue)
         End If

@@ -13,19 +13,19 @@ Partial Public Class FormStockWizard
    Private Function GetDerCalcMethod(ByVal v_sDerType As String) As Integer
       Select Case v_sDerType
          Case "DCI"
-            If Left(cmbDerDCICurrPair.Text, 3) = cmbDerDCIBaseCurr.Text Then
+            If Strings.Left(cmbDerDCICurrPair.Text, 3) = cmbDerDCIBaseCurr.Text Then
                Return 1
             Else
                Return -1
             End If
          Case "FWD"
-            If Left(cmbFwdCurrPair.Text, 3) = cmbFwdHedgeCurr.Text Then
+            If Strings.Left(cmbFwdCurrPair.Text, 3) = cmbFwdHedgeCurr.Text Then
                Return 1
             Else
                Return -1
             End If
          Case "DRS"
-            If Left(cmbIRSCurrPair.Text, 3) = cmbIRSRoundCurr.Text Then
+            If Strings.Left(cmbIRSCurrPair.Text, 3) = cmbIRSRoundCurr.Text Then
                Return 1
             Else
                Return -1
@@ -38,7 +38,7 @@ Partial Public Class FormStockWizard
    ''' The cached base and quote codes are cleared first, so a pair that does not split into exactly
    ''' two parts on "/" leaves both empty.
    ''' </summary>
-   Private Sub cmbDerDCICurrPair_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub cmbDerDCICurrPair_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDerDCICurrPair.EditValueChanged
 
       cmbDerDCIAltCurr.SetMyValue("")
       cmbDerDCIBaseCurr.SetMyValue("")

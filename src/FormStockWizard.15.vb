@@ -241,9 +241,9 @@ Partial Public Class FormStockWizard
             ' cmbLNType_SelectedIndexChanged.
             Me.calcLNRebatableRate.Enabled = False
             Me.pcLNCurrPair.Visible = True
-            Me.pcLNCurrAll.Location = New Drawing.Point(48, 175)
+            Me.pcLNCurrAll.Location = New System.Drawing.Point(48, 175)
             Me.pcTxLNCurr1.Visible = True
-            Me.pcTxLNCurrAll.Location = New Drawing.Point(333, 49)
+            Me.pcTxLNCurrAll.Location = New System.Drawing.Point(333, 49)
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -412,17 +412,17 @@ Partial Public Class FormStockWizard
                     ' DLN has no currency pair, so the pair panel is hidden and the currency
                     ' panels move into the freed space. DCI restores the positions used in LoadLN.
                     Me.pcLNCurrPair.Visible = False
-                    Me.pcLNCurrAll.Location = New Drawing.Point(48, 125)
+                    Me.pcLNCurrAll.Location = New System.Drawing.Point(48, 125)
                     Me.pcTxLNCurr1.Visible = False
-                    Me.pcTxLNCurrAll.Location = New Drawing.Point(259, 49)
+                    Me.pcTxLNCurrAll.Location = New System.Drawing.Point(259, 49)
                     lblLNRoundCurr.Text = MYLanguage.Lbl_RoundCurr
                     lblLNSettleCurr.Text = MYLanguage.Lbl_SettleCurrency
                 Case 1 ' DCI
                     txtLNType.Text = cmbLNType.EditValue
                     Me.pcLNCurrPair.Visible = True
-                    Me.pcLNCurrAll.Location = New Drawing.Point(48, 175)
+                    Me.pcLNCurrAll.Location = New System.Drawing.Point(48, 175)
                     Me.pcTxLNCurr1.Visible = True
-                    Me.pcTxLNCurrAll.Location = New Drawing.Point(333, 49)
+                    Me.pcTxLNCurrAll.Location = New System.Drawing.Point(333, 49)
                     lblLNRoundCurr.Text = MYLanguage.Lbl_BaseCurrency
                     lblLNSettleCurr.Text = MYLanguage.Lbl_AlternateCurrency
             End Select

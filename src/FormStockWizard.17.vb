@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
-Imports ObreRo.FendarenServiceRef
+Imports FendarenServiceRef
 Imports Ionic.Zip
-Imports ObreRo.FendarenServiceRef.RS_SDFGeneral
-Imports ObreRo.FendarenServiceRef.RS_SDFTran
+Imports FendarenServiceRef.RS_SDFGeneral
+Imports FendarenServiceRef.RS_SDFTran
 Imports System.Math
 Imports FendarenControls
 Imports System.Transactions

@@ -9,6 +9,15 @@ Partial Public Class FormStockWizard
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
+    ''' The wizard's mode, as RadioGrpMode numbers its items: 0 new security, 1 edit, 2 duplicate.
+    ''' </summary>
+    Private Enum EnuRadioGrpMode
+        NewSecurity = 0
+        Edit = 1
+        Duplicate = 2
+    End Enum
+
+    ''' <summary>
     ''' Runs when the new code box is validated and when any of the three cash combos loses focus,
     ''' so a code built from the combos is checked as soon as the user leaves one of them. A code
     ''' counts as available only if neither the table for the selected asset class nor the general

@@ -244,7 +244,7 @@ Partial Public Class FormStockWizard
                 utfRADARsectable = FendarenServices.RadarUTFService.getUTFSecurity(txtUTFCode.EditValue.ToString)
                 If utfRADARsectable.Rows.Count > 0 Then
                     Me.lblUTFNewCodeStatus.Text = MYLanguage.Str_NotAvailable
-                    Me.lblUTFNewCodeStatus.ForeColor = Drawing.Color.Red
+                    Me.lblUTFNewCodeStatus.ForeColor = System.Drawing.Color.Red
                     Me.lblUTFNewCodeStatus.Appearance.Image = My.Resources.Resources.Fendaren_Indicator_No
                     txtUTFCode.Focus()
                     Exit Sub
@@ -254,13 +254,13 @@ Partial Public Class FormStockWizard
                 sdftable = FendarenServices.SDFTranService.GetSecurityByStockCode(txtUTFCode.EditValue.ToString)
                 If sdftable.Rows.Count > 0 Then
                     Me.lblUTFNewCodeStatus.Text = MYLanguage.Str_NotAvailable
-                    Me.lblUTFNewCodeStatus.ForeColor = Drawing.Color.Red
+                    Me.lblUTFNewCodeStatus.ForeColor = System.Drawing.Color.Red
                     Me.lblUTFNewCodeStatus.Appearance.Image = My.Resources.Resources.Fendaren_Indicator_No
                     txtUTFCode.Focus()
                     Exit Sub
                 Else
                     Me.lblUTFNewCodeStatus.Text = MYLanguage.Str_Available
-                    Me.lblUTFNewCodeStatus.ForeColor = Drawing.Color.Green
+                    Me.lblUTFNewCodeStatus.ForeColor = System.Drawing.Color.Green
                     Me.lblUTFNewCodeStatus.Appearance.Image = My.Resources.Resources.Fendaren_Indicator_Yes
                 End If
 

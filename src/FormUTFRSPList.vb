@@ -42,7 +42,7 @@ Public Class FormUTFRSPList
     Private Sub ComboControl_ButtonPressed(ByVal sender As Object, ByVal e As Controls.ButtonPressedEventArgs)
         Try
             ' Only the drop-down button loads the list. The Delete button does nothing here.
-            If e.Button.Kind = Controls.ButtonPredefines.Combo Then
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
                 LoadCMB(sender)
                 sender.ShowPopup()
             End If

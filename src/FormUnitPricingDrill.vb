@@ -18,6 +18,16 @@ Public Class FormUnitPricingDrill
     Private VarBFundCur As String
     Private VarMCFundCur As String
     Private VarMCFundCode As String
+    ' The GL filter of each cash flow subgroup that the CF drill sends to the service (defined nowhere in the files: the subgroup's name).
+    Private VarrCFCash As String = "CF Cash", VarrCFTradeDebtor As String = "CF Trade Debtor", VarrCFTrdeCreditor As String = "CF Trade Creditor"
+    Private VarrCFMgmtDebtor As String = "CF Management Debtor", VarrCFMgmtCreditor As String = "CF Management Creditor", VarrCFDividendAccrual As String = "CF Dividend Accrual"
+    Private VarrCFDividendTaxRecoverable As String = "CF Dividend Tax Recoverable", VarrCFOtherDebtor As String = "CF Other Debtor", VarrCFOtherCreditor As String = "CF Other Creditor"
+    Private VarrCFProvisionTax As String = "CF Provision Tax", VarrCFProvisionDeferTax As String = "CF Provision Deffer Tax", VarrCFProvisionDistribution As String = "CF Provision Distribution"
+    Private VarrCFMgmtFee As String = "CF Management Fee BF", VarrCFMgmtRebate As String = "CF Management Rebate BF", VarrCFTrusteeFee As String = "CF Trustee Fee BF"
+    Private VarrCFAuditorFee As String = "CF Auditor Fee BF", VarrCFCustodianFee As String = "CF Custodian Fee BF", VarrCFBrokerageFee As String = "CF Brokerage Fee BF"
+    Private VarrCFOthChrges1 As String = "CF Oth. Chrgs 1 BF", VarrCFOthChrges2 As String = "CF Oth. Chrgs 2 BF", VarrCFOthChrge3 As String = "CF Oth. Chrgs 3 BF"
+    Private VarrCFLicenseFee As String = "CF Licenses Fee BF", VarrCFGSTRevCharge As String = "CF GST Reverse Charge BF", VarrCFPerfmFee As String = "CF Performance Fee BF"
+    Private VarrCFAUMChrges1 As String = "CF AUM Charges 1 BF", VarrCFAUMChrges2 As String = "CF AUM Charges 2 BF"
 
 #Region "Preparation"
 

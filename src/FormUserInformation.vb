@@ -351,7 +351,7 @@ Public Class FormUserInformation
                 Dim dtUserRole As New RS_Setting.dsClSecurity._User_UserRoleDataTable
                 dtUserRole = FendarenServices.SettingService.Get_User_UserRoleByUserID(m_UserID)
 
-                For Each Data In dtUserRole
+                For Each Data As DataRow In dtUserRole
                     Data.Delete()
                 Next
                 Dim i As Integer

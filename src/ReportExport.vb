@@ -1,6 +1,7 @@
 Imports System.IO
 Public Class ReportExport
     Friend sRptLocation As String
+    Friend ObjRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument
     ''' <summary>
     ''' Exports ObjRpt to v_sRptPath\v_sReqID plus an extension chosen by type, matched
     ''' case-insensitively. For example, "C:\Out", "42", "pdf" gives "C:\Out\42.pdf". An unmatched

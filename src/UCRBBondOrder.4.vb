@@ -340,7 +340,7 @@ Partial Public Class UCRBBondOrder
         End If
     End Sub
 
-    Private Sub gcBondPurchaseView_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub gcBondPurchaseView_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gcBondPurchaseView.KeyUp
         Try
             Dim HandleRow As Integer
             HandleRow = Me.gcBondPurchaseView.RowCount - 1
@@ -364,7 +364,7 @@ Partial Public Class UCRBBondOrder
         End Try
     End Sub
 
-    Private Sub gcBondPurchaseView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub gcBondPurchaseView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gcBondPurchaseView.KeyDown
         Try
             If e.KeyCode = Keys.Delete Then
                 Dim rIndex As Integer = Me.gcBondPurchaseView.FocusedRowHandle

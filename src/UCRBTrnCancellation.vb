@@ -15,43 +15,43 @@ Public Class UCRBTrnCancellation
     Private Sub ApplyUIText()
         Dim mIslamicFlag As Boolean = FendarenServices.UtilityService.GetCompanySetting("CoIslamicFlag")
 
-        GcBndTrnCancellation.Text = MainMdl.MYLanguage().Hdr_BondTrnCancellation
-        LblTransactionType.Text = MainMdl.MYLanguage().Lbl_TransactionType
-        LblFundCode.Text = MainMdl.MYLanguage().Lbl_FundCode
-        lblStock.Text = MainMdl.MYLanguage().Lbl_StockCode
-        btnEnquiry.Text = MainMdl.MYLanguage().Btn_Enquiry
-        btnEnquiry.SuperTip = GetSuperTips(MainMdl.MYLanguage().Stt_Enquiry, MainMdl.MYLanguage().Stc_Enquiry)
-        btnCancelTrn.Text = MainMdl.MYLanguage().Btn_Confirm
+        GcBndTrnCancellation.Text = MainMdl.MYLanguage.Hdr_BondTrnCancellation
+        LblTransactionType.Text = MainMdl.MYLanguage.Lbl_TransactionType
+        LblFundCode.Text = MainMdl.MYLanguage.Lbl_FundCode
+        lblStock.Text = MainMdl.MYLanguage.Lbl_StockCode
+        btnEnquiry.Text = MainMdl.MYLanguage.Btn_Enquiry
+        btnEnquiry.SuperTip = GetSuperTips(MainMdl.MYLanguage.Stt_Enquiry, MainMdl.MYLanguage.Stc_Enquiry)
+        btnCancelTrn.Text = MainMdl.MYLanguage.Btn_Confirm
 
 
-        CmbTranType.Text = MainMdl.MYLanguage().Str_Buy
-        CmbTranType.Properties.Items(0) = MainMdl.MYLanguage().Str_Buy
+        CmbTranType.Text = MainMdl.MYLanguage.Str_Buy
+        CmbTranType.Properties.Items(0) = MainMdl.MYLanguage.Str_Buy
 
-        CmbTranType.Properties.Items(1) = MainMdl.MYLanguage().Str_Sell
+        CmbTranType.Properties.Items(1) = MainMdl.MYLanguage.Str_Sell
 
-        gccCheck.Caption = MainMdl.MYLanguage().Col_Select
-        gvColTranID.Caption = MainMdl.MYLanguage().Col_TransactionID
-        gccFundCode.Caption = MainMdl.MYLanguage().Col_FundCode
-        gccStock.Caption = MainMdl.MYLanguage().Col_StockCode
-        gccUnitFaceValue.Caption = MainMdl.MYLanguage().Col_UnitFaceValue
-        gccSCProceed.Caption = MainMdl.MYLanguage().Col_SCNetProceed
+        gccCheck.Caption = MainMdl.MYLanguage.Col_Select
+        gvColTranID.Caption = MainMdl.MYLanguage.Col_TransactionID
+        gccFundCode.Caption = MainMdl.MYLanguage.Col_FundCode
+        gccStock.Caption = MainMdl.MYLanguage.Col_StockCode
+        gccUnitFaceValue.Caption = MainMdl.MYLanguage.Col_UnitFaceValue
+        gccSCProceed.Caption = MainMdl.MYLanguage.Col_SCNetProceed
         If mIslamicFlag = True Then
-            gccAccInt.Caption = MainMdl.MYLanguage().Col_AccruedProfit
+            gccAccInt.Caption = MainMdl.MYLanguage.Col_AccruedProfit
         Else
-            gccAccInt.Caption = MainMdl.MYLanguage().Col_AccruedInterest
+            gccAccInt.Caption = MainMdl.MYLanguage.Col_AccruedInterest
         End If
-        gccMaturity.Caption = MainMdl.MYLanguage().Col_MaturityDate
-        gvColCoupon.Caption = MainMdl.MYLanguage().Col_Coupon
-        gvColPrice.Caption = MainMdl.MYLanguage().Col_Price
-        gvColYield.Caption = MainMdl.MYLanguage().Col_Yield
-        gvColCounterParty.Caption = MainMdl.MYLanguage().Col_CounterPartyCode
-        gvColUploadFlag.Caption = MainMdl.MYLanguage().Col_Uploaded
+        gccMaturity.Caption = MainMdl.MYLanguage.Col_MaturityDate
+        gvColCoupon.Caption = MainMdl.MYLanguage.Col_Coupon
+        gvColPrice.Caption = MainMdl.MYLanguage.Col_Price
+        gvColYield.Caption = MainMdl.MYLanguage.Col_Yield
+        gvColCounterParty.Caption = MainMdl.MYLanguage.Col_CounterPartyCode
+        gvColUploadFlag.Caption = MainMdl.MYLanguage.Col_Uploaded
 
-        CmbTranType.SuperTip = GetSuperTips(MainMdl.MYLanguage().Stt_TransactionType, MainMdl.MYLanguage().Stc_TransactionType)
-        cmbFund.SuperTip = GetSuperTips(MainMdl.MYLanguage().Stt_FundCode, MainMdl.MYLanguage().Stc_FundCode)
-        cmbStock.SuperTip = GetSuperTips(MainMdl.MYLanguage().Stt_StockCode, MainMdl.MYLanguage().Stc_StockCode)
-        btnEnquiry.SuperTip = GetSuperTips(MainMdl.MYLanguage().Stt_Enquiry, MainMdl.MYLanguage().Stc_Enquiry)
-        btnCancelTrn.SuperTip = GetSuperTips(MainMdl.MYLanguage().Stt_Cancel, MainMdl.MYLanguage().Stc_CancelTransaction)
+        CmbTranType.SuperTip = GetSuperTips(MainMdl.MYLanguage.Stt_TransactionType, MainMdl.MYLanguage.Stc_TransactionType)
+        cmbFund.SuperTip = GetSuperTips(MainMdl.MYLanguage.Stt_FundCode, MainMdl.MYLanguage.Stc_FundCode)
+        cmbStock.SuperTip = GetSuperTips(MainMdl.MYLanguage.Stt_StockCode, MainMdl.MYLanguage.Stc_StockCode)
+        btnEnquiry.SuperTip = GetSuperTips(MainMdl.MYLanguage.Stt_Enquiry, MainMdl.MYLanguage.Stc_Enquiry)
+        btnCancelTrn.SuperTip = GetSuperTips(MainMdl.MYLanguage.Stt_Cancel, MainMdl.MYLanguage.Stc_CancelTransaction)
     End Sub
 
     Public Sub New()

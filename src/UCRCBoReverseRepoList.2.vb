@@ -27,7 +27,7 @@ Partial Public Class UCRCBoReverseRepoList
     ''' policy. The date is read once per instance and is not refreshed while the control stays
     ''' open.
     ''' </summary>
-    Dim dtBoBizDate As Date = GetBoBizDate(0, 0)
+    Dim dtBoBizDate As Date = FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Public strMsgSecurityCodeNotFound As String = ""
     Public strMsgHdrSecurityCodeNotFound As String = ""
     Public strMsgDataValidationFail As String = ""

@@ -326,12 +326,12 @@ Public Class UCRCCashFlowManagement
         End Try
     End Sub
 
-    Private Sub grdCashFlowTrn_InvalidRowException(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs)
+    Private Sub grdCashFlowTrn_InvalidRowException(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs) Handles grdCashFlowTrn.InvalidRowException
         ' NoAction stops the grid from showing its own error dialog for an invalid row.
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Private Sub grdCashFlowTrn_ValidatingEditor(sender As Object, e As BaseContainerValidateEditorEventArgs)
+    Private Sub grdCashFlowTrn_ValidatingEditor(sender As Object, e As BaseContainerValidateEditorEventArgs) Handles grdCashFlowTrn.ValidatingEditor
         Dim view As GridView = CType(sender, GridView)
 
         Try

@@ -42,6 +42,9 @@ Partial Public Class UCRCFundBankDetails
                         .Component = Me.GCBank,
                         .EnablePageDialog = True
                         }
+                        AddHandler printableLink.CreateMarginalHeaderArea, AddressOf PrintableComponentLink1_CreateMarginalHeaderArea
+                        AddHandler printableLink.CreateMarginalFooterArea, AddressOf PrintableComponentLink1_CreateMarginalFooterArea
+                        AddHandler printableLink.CreateDetailArea, AddressOf PrintableComponentLink1_CreateDetailArea
 
                         ps.PageSettings.Landscape = True
                         ps.PageSettings.TopMargin = 150

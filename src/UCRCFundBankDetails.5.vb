@@ -27,7 +27,7 @@ Partial Public Class UCRCFundBankDetails
         ' The title date is the business date for the current CP code, not the machine clock.
         Try
             ' Specify the header text.
-            Dim headerText As String = String.Format("Fund Cash Flow Details as at {0}", FendarenServices.UtilityService.GetBoBizDate(BoTypeSystem.SystemDateCpGroup, UtilityService.sCurrentCPCode).ToString("dd-MMM-yyyy"))
+            Dim headerText As String = String.Format("Fund Cash Flow Details as at {0}", FendarenServices.UtilityService.GetBoBizDate().ToString("dd-MMM-yyyy"))
 
             ' Specify the text format.
             e.Graph.StringFormat = New BrickStringFormat(StringAlignment.Near)
@@ -61,7 +61,7 @@ Partial Public Class UCRCFundBankDetails
             Dim dt As DataTable = CType(GCBank.DataSource, DataTable)
 
             Dim addNewFundForm As New FormRCAddFundBankDetails
-            addNewFundForm.CurrencyCode = CmbCurrency.Text
+            addNewFundForm.set_CurrencyCode(CmbCurrency.Text)
             ' ShowDialog blocks until the dialog closes, so the fund code is read only afterwards.
             addNewFundForm.ShowDialog()
             Dim NewFundCode As String = ""

@@ -684,7 +684,7 @@ Public Class UCRCFundBankDetailsNorrotor
         Try
             Dim v_Source As DataTable = DirectCast(GCBank.DataSource, DataTable)
             Dim frmAddCashFund As New FormRCAddFundBankDetails
-            frmAddCashFund.CurrencyCode = CmbCurrency.Text
+            frmAddCashFund.set_CurrencyCode(CmbCurrency.Text)
             frmAddCashFund.ShowDialog()
             Dim v_fundcode As String = ""
             v_fundcode = frmAddCashFund.Get_NewFundCode

@@ -23,12 +23,12 @@ Partial Public Class UCRCRptPrinting
     Dim DTCP As New RS_SDFCP.dsSDFCP.aaAAACounterPartySdfDataTable
     Dim PrintFlag As String = ""
 
-    Dim dtBizdate As Date = GetBoBizDate(0, 0)
+    Dim dtBizdate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
     ''' <summary>
     ''' Field initialisers run once when the control is built, so this maximum and dtBizdate keep
     ''' those values for the life of the screen.
     ''' </summary>
-    Dim iMaxPrintPage As Integer = GetMaxPrintPage()
+    Dim iMaxPrintPage As Integer = FendarenServiceRef.FendarenServices.RadarCashService.GetMaxPrintPage()
 
     '---------------------------------------------
     Dim boThisIsFI As Boolean
@@ -228,9 +228,9 @@ Partial Public Class UCRCRptPrinting
             Me.GcCashFlow.DataSource = Nothing
             DTPlacement.Rows.Clear()
 
-            Dim dtCFProcessingDate As Date = GetBoBizDate(0, 0)
+            Dim dtCFProcessingDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
 
-            DTPlacement = GetRptCashFlowDetails(v_sPlaceFlag, v_sFund, dtCFProcessingDate, v_iPrintPageFlag)
+            DTPlacement = FendarenServiceRef.FendarenServices.RadarCashService.GetRptCashFlowDetails(v_sPlaceFlag, v_sFund, dtCFProcessingDate, v_iPrintPageFlag)
 
 
             Dim strCPCustCode As String
@@ -244,7 +244,7 @@ Partial Public Class UCRCRptPrinting
                 ' The report header uses the counterparty of the first row only, so it expects
                 ' every row to share that counterparty.
                 strCPCustCode = DTPlacement(0).qCPCode
-                DTCP = GetCounterPartyByCPCode(strCPCustCode)
+                DTCP = FendarenServiceRef.FendarenServices.SDFCPService.GetCounterPartyByCPCode(strCPCustCode)
             End If
 
             GcCashFlow.Enabled = True
@@ -273,7 +273,7 @@ Partial Public Class UCRCRptPrinting
             PrintFlag = "CashFlow"
             If chkAutoPrintByPrintPageFlag.Checked = True Then
                 Dim iPageFlag, iMaxPrintPages As Integer
-                iPageFlag = GetMaxPrintPage()
+                iPageFlag = FendarenServiceRef.FendarenServices.RadarCashService.GetMaxPrintPage()
                 iMaxPrintPages = iMaxPrintPage
                 iPageFlag = 0
                 ' The bound is inclusive: with iMaxPrintPages = 3 the loop loads and previews page
@@ -378,11 +378,11 @@ Partial Public Class UCRCRptPrinting
                 ' Every PrintFlag other than CashFlow or Holding lands here, "Placement" included.
                 ' These titles use g_dtSysNow rather than dtBizdate, and only this branch fills
                 ' the signature block on the right.
-                strReportTitle = "Placement Details As At " & g_dtSysNow & vbCrLf
+                strReportTitle = "Placement Details As At " & FendarenServices.UtilityService.g_dtSysNow & vbCrLf
 
                 e.Graph.StringFormat = New BrickStringFormat(StringAlignment.Near)
                 strUserInfo = "Prepared By: " + SecurityManager.CurrentUser.U_ID + vbCrLf _
-                        + "Time Stamp : " & g_dtSysNow & vbCrLf _
+                        + "Time Stamp : " & FendarenServices.UtilityService.g_dtSysNow & vbCrLf _
                         + "Check By   : " & vbCrLf _
                         + vbCrLf + "Approved By   : " & vbCrLf & Chr(9) & "-------------------------------------------------- " & vbCrLf & Chr(9) & "     Authorised Signatures"
             End If
@@ -437,7 +437,7 @@ Partial Public Class UCRCRptPrinting
                 ' The cash-flow report puts the signature block in the report header instead of
                 ' the marginal header.
                 Dim strUserInfo As String = "Prepared By: " + SecurityManager.CurrentUser.U_ID + vbCrLf _
-                            + "Time Stamp : " & g_dtSysNow & vbCrLf _
+                            + "Time Stamp : " & FendarenServices.UtilityService.g_dtSysNow & vbCrLf _
                             + "Check By   : " & vbCrLf _
                             + vbCrLf + "Approved By: " & vbCrLf & Chr(9) & "-------------------------------------------------- " & vbCrLf & Chr(9) & "     Authorised Signatures"
 
@@ -474,7 +474,7 @@ Partial Public Class UCRCRptPrinting
                 e.Graph.DrawString(HeaderInfo, Color.Black, PageHeaderRect, BorderSide.None)
 
                 Dim strUserInfo As String = "Prepared By: " + SecurityManager.CurrentUser.U_ID + vbCrLf _
-                            + "Time Stamp : " & g_dtSysNow & vbCrLf _
+                            + "Time Stamp : " & FendarenServices.UtilityService.g_dtSysNow & vbCrLf _
                             + "Check By   : " & vbCrLf _
                             + vbCrLf + "Approved By   : " & vbCrLf & Chr(9) & "-------------------------------------------------- " & vbCrLf & Chr(9) & "     Authorised Signatures"
 

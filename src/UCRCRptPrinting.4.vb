@@ -20,8 +20,6 @@ Imports System.Runtime.Remoting.Contexts
 Partial Public Class UCRCRptPrinting
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Private Property PrintingSystem1 As DevExpress.XtraPrinting.PrintingSystem
-
 #Region "Placement"
 
     ''' <summary>

@@ -190,7 +190,7 @@ Partial Public Class UCRDLNKDealEntry
             DTLNK.Rows.Clear()
 
             Dim oRow As DataRow
-            Dim oInst As RS_RadarPortFolio.DsBrisaNorFo.FoAAAInstructionTrnDataTable =
+            Dim oInst As RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnDataTable =
             FendarenServices.RadarPortFolioService.GetFoAAAInstructionTrnByMultipleID(v_sInstructionID)
 
             If oInst.Rows.Count > 0 Then

@@ -88,7 +88,7 @@ Partial Public Class UCRDLNKDealEntry
     ''' </summary>
     Private Sub gvDCIDeal_KeyUp(sender As Object, e As KeyEventArgs) Handles gvLNKDeal.KeyUp, gvLNKDeal.KeyDown
         Try
-            If e.KeyCode = vbKeyReturn And bNew Then
+            If e.KeyCode = Keys.Return And bNew Then
                 With gvLNKDeal
                     Dim i As Integer = .RowCount - 1
                     Dim sFund As String = .GetRowCellValue(i, gccFundCode)
@@ -100,7 +100,7 @@ Partial Public Class UCRDLNKDealEntry
                     End If
                 End With
             End If
-            If e.KeyCode = vbKeyInsert And bNew Then
+            If e.KeyCode = Keys.Insert And bNew Then
                 With gvLNKDeal
                     Dim i As Integer = .RowCount - 1
                     ' On an empty grid, Insert adds the first row without any checks.
@@ -116,7 +116,7 @@ Partial Public Class UCRDLNKDealEntry
                     End If
                 End With
             End If
-            If e.KeyCode = vbKeyDelete And bNew Then
+            If e.KeyCode = Keys.Delete And bNew Then
                 If MessageBox.Show(MYLanguage.Str_ConfirmDelete & "?", MYLanguage.Str_Confirmation, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     ' This deletes the focused row, which need not be the last one.
                     gvLNKDeal.DeleteRow(gvLNKDeal.FocusedRowHandle)

@@ -36,8 +36,8 @@ Partial Public Class UCRDLNKDealEntry
     ''' These arrays are declared without a size, so each stays Nothing until an array is assigned.
     ''' Reading an element or its Length before then throws NullReferenceException.
     ''' </summary>
-    Dim objStock(), objWS(), objFO(), objBO(), objOth() As Object
-    Dim objGrid(), objWSGrid(), objAll() As Object
+    Dim objOth() As Object
+    Dim objAll() As Object
 
     ''' <summary>
     ''' String fields start as Nothing, not "", so a length or method call on them before assignment
@@ -47,8 +47,6 @@ Partial Public Class UCRDLNKDealEntry
     Private sTrnID As String
     Private sFundClientCode As String
     Private sFundClientName As String
-    'Point Special Control 
-    Private sQuoteCurr As String
 
     'Temporary use variable
     Private sPending As String

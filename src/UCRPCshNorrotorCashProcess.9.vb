@@ -143,15 +143,15 @@ Partial Public Class UCRPCshNorrotorCashProcess
                                                 ' is logged, but the row is still exported.
                                                 If nr("FundAccountNumber") = "0" Then
                                                     lbMsg.Items.Add("Generate Xenos Upload File. Error: Cannot Map Fund Code - " & dtXenosCash.Item(d).qFundCode)
-                                                    AddSODEODExcp("", "XenosCash", "Generate Xenos Upload File. Error: Cannot Map Fund Code - " & dtXenosCash.Item(d).qFundCode)
+                                                    FendarenServiceRef.FendarenServices.SettingService.AddSODEODExcp("", "XenosCash", "Generate Xenos Upload File. Error: Cannot Map Fund Code - " & dtXenosCash.Item(d).qFundCode)
                                                 End If
 
-                                                nr("CounterPartyAccountNo") = GetDesc("qExtCode", "FoCTMMapStockPdf", "qLocalCode", dtXenosCash.Item(d).qCPCode, " and SourceType = 'XenosCP'")
+                                                nr("CounterPartyAccountNo") = FendarenServices.UtilityService.GetDesc("qExtCode", "FoCTMMapStockPdf", "qLocalCode", dtXenosCash.Item(d).qCPCode, " and SourceType = 'XenosCP'")
                                                 ' Same rule for counterparties: "0" from the lookup
                                                 ' is logged, and the row is kept.
                                                 If nr("CounterPartyAccountNo") = "0" Then
                                                     lbMsg.Items.Add("Generate Xenos Upload File. Error: Cannot Map CP Code - " & dtXenosCash.Item(d).qCPCode)
-                                                    AddSODEODExcp("", "XenosCash", "Generate Xenos Upload File. Error: Cannot Map CP Code - " & dtXenosCash.Item(d).qCPCode)
+                                                    FendarenServiceRef.FendarenServices.SettingService.AddSODEODExcp("", "XenosCash", "Generate Xenos Upload File. Error: Cannot Map CP Code - " & dtXenosCash.Item(d).qCPCode)
                                                 End If
 
                                                 nr("TradeType") = "Term Depo Taken/Placed"
@@ -167,7 +167,7 @@ Partial Public Class UCRPCshNorrotorCashProcess
                                                 ' The day-count basis is looked up per stock code
                                                 ' and replaces the value from the previous row
                                                 ' before the interest formula uses it.
-                                                iBasis = GetDesc("Basis", "aaCshSecurityPdf", "qCshLink", dtXenosCash.Item(d).qStockCode, "")
+                                                iBasis = FendarenServices.UtilityService.GetDesc("Basis", "aaCshSecurityPdf", "qCshLink", dtXenosCash.Item(d).qStockCode, "")
                                                 ' Interest is FaceValue × Tenor × Rate ÷ basis,
                                                 ' rounded to 2 places; for example 1,000,000 × 30
                                                 ' days × 0.04 ÷ 365 = 3287.67.

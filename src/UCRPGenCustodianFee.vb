@@ -375,6 +375,11 @@ Public Class UCRPGenCustodianFee
         End Try
     End Sub
 
+    Private Sub GridView1_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+        ' A tick in Selection changes the count of checked transactions that btnReverse reads.
+        If e.Column.FieldName = "Selection" Then GridView1.UpdateTotalSummary()
+    End Sub
+
     Public Sub New()
 
         ' This call is required by the designer.

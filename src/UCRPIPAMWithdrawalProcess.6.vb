@@ -197,55 +197,55 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
                 For j = 0 To dtdbProfile.Rows.Count - 1 Step 1
 
-                    drNew = dtCapital.NewRow
+                    drNew = Me.dtCapital.NewRow
 
-                    drNew(dtCapital.Columns("Select")) = True
-                    drNew(dtCapital.Columns("qFundCode")) = dtdbProfile(j).qFundCode
-                    drNew(dtCapital.Columns("FundName")) = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("FundDesc", "aaAAAFundSdf", "qFundCode", dtdbProfile(j).qFundCode, "")
-                    drNew(dtCapital.Columns("NotificationDate")) = dtdbProfile(j).NotificationDate
+                    drNew(Me.dtCapital.Columns("Select")) = True
+                    drNew(Me.dtCapital.Columns("qFundCode")) = dtdbProfile(j).qFundCode
+                    drNew(Me.dtCapital.Columns("FundName")) = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("FundDesc", "aaAAAFundSdf", "qFundCode", dtdbProfile(j).qFundCode, "")
+                    drNew(Me.dtCapital.Columns("NotificationDate")) = dtdbProfile(j).NotificationDate
                     If dtdbProfile(j).GenFeeDate <> "1-1-3000" Then
-                        drNew(dtCapital.Columns("ProcessDate")) = dtdbProfile(j).GenFeeDate
+                        drNew(Me.dtCapital.Columns("ProcessDate")) = dtdbProfile(j).GenFeeDate
                     Else
-                        drNew(dtCapital.Columns("ProcessDate")) = dtdbProfile(j).ProcessDate
+                        drNew(Me.dtCapital.Columns("ProcessDate")) = dtdbProfile(j).ProcessDate
                     End If
-                    drNew(dtCapital.Columns("Amount")) = dtdbProfile(j).GrossProceed
-                    drNew(dtCapital.Columns("Type")) = dtdbProfile(j).Type
-                    drNew(dtCapital.Columns("Remark")) = dtdbProfile(j).Remarks
+                    drNew(Me.dtCapital.Columns("Amount")) = dtdbProfile(j).GrossProceed
+                    drNew(Me.dtCapital.Columns("Type")) = dtdbProfile(j).Type
+                    drNew(Me.dtCapital.Columns("Remark")) = dtdbProfile(j).Remarks
                     If dtdbProfile(j).Status = "W" Then
-                        drNew(dtCapital.Columns("Status")) = "Waiting Approval"
+                        drNew(Me.dtCapital.Columns("Status")) = "Waiting Approval"
                     ElseIf dtdbProfile(j).Status = "C1" Then
-                        drNew(dtCapital.Columns("Status")) = "Request Rejected"
+                        drNew(Me.dtCapital.Columns("Status")) = "Request Rejected"
                     ElseIf dtdbProfile(j).Status = "P" Then
-                        drNew(dtCapital.Columns("Status")) = "Waiting Stock Sold Off"
+                        drNew(Me.dtCapital.Columns("Status")) = "Waiting Stock Sold Off"
                     ElseIf dtdbProfile(j).Status = "S" Then
-                        drNew(dtCapital.Columns("Status")) = "Stock Sold Off"
+                        drNew(Me.dtCapital.Columns("Status")) = "Stock Sold Off"
                     ElseIf dtdbProfile(j).Status = "F" Then
-                        drNew(dtCapital.Columns("Status")) = "Gen Fee Done"
+                        drNew(Me.dtCapital.Columns("Status")) = "Gen Fee Done"
                     ElseIf dtdbProfile(j).Status = "A" Then
-                        drNew(dtCapital.Columns("Status")) = "Waiting Final Upload"
+                        drNew(Me.dtCapital.Columns("Status")) = "Waiting Final Upload"
                     ElseIf dtdbProfile(j).Status = "C" Then
-                        drNew(dtCapital.Columns("Status")) = "Request Rejected"
+                        drNew(Me.dtCapital.Columns("Status")) = "Request Rejected"
                     ElseIf dtdbProfile(j).Status = "U" Then
-                        drNew(dtCapital.Columns("Status")) = "Transaction Uploaded"
+                        drNew(Me.dtCapital.Columns("Status")) = "Transaction Uploaded"
                     ElseIf dtdbProfile(j).Status = "T" Then
-                        drNew(dtCapital.Columns("Status")) = "Completed"
+                        drNew(Me.dtCapital.Columns("Status")) = "Completed"
 
                     End If
-                    drNew(dtCapital.Columns("qTempTrnID")) = dtdbProfile(j).qTempTrnID
-                    drNew(dtCapital.Columns("qBatchID")) = dtdbProfile(j).qBatchID
-                    drNew(dtCapital.Columns("ExpMngFee")) = dtdbProfile(j).ExpMngFee
-                    drNew(dtCapital.Columns("ExpCustFee")) = dtdbProfile(j).ExpCustFee
-                    drNew(dtCapital.Columns("ExpPerformanceFee")) = dtdbProfile(j).ExpPerformanceFee
-                    drNew(dtCapital.Columns("ExpBankCharges")) = dtdbProfile(j).ExpBankCharges
-                    drNew(dtCapital.Columns("ReportDateOne")) = dtdbProfile(j).ReportDateOne
-                    drNew(dtCapital.Columns("ReportDateTwo")) = dtdbProfile(j).ReportDateTwo
-                    drNew(dtCapital.Columns("ChequeNo")) = dtdbProfile(j).ChequeNo
-                    drNew(dtCapital.Columns("ChequeDate")) = dtdbProfile(j).ChequeDate
-                    drNew(dtCapital.Columns("ExpMaintenanceFee")) = dtdbProfile(j).ExpMaintenanceFee
-                    drNew(dtCapital.Columns("ExpWrapFee")) = dtdbProfile(j).ExpWrapFee
-                    drNew(dtCapital.Columns("SettCurr")) = dtdbProfile(j).SettCurr
-                    drNew(dtCapital.Columns("PayCurr")) = dtdbProfile(j).PayCurr
-                    drNew(dtCapital.Columns("Inactive")) = dtdbProfile(j).Inactive
+                    drNew(Me.dtCapital.Columns("qTempTrnID")) = dtdbProfile(j).qTempTrnID
+                    drNew(Me.dtCapital.Columns("qBatchID")) = dtdbProfile(j).qBatchID
+                    drNew(Me.dtCapital.Columns("ExpMngFee")) = dtdbProfile(j).ExpMngFee
+                    drNew(Me.dtCapital.Columns("ExpCustFee")) = dtdbProfile(j).ExpCustFee
+                    drNew(Me.dtCapital.Columns("ExpPerformanceFee")) = dtdbProfile(j).ExpPerformanceFee
+                    drNew(Me.dtCapital.Columns("ExpBankCharges")) = dtdbProfile(j).ExpBankCharges
+                    drNew(Me.dtCapital.Columns("ReportDateOne")) = dtdbProfile(j).ReportDateOne
+                    drNew(Me.dtCapital.Columns("ReportDateTwo")) = dtdbProfile(j).ReportDateTwo
+                    drNew(Me.dtCapital.Columns("ChequeNo")) = dtdbProfile(j).ChequeNo
+                    drNew(Me.dtCapital.Columns("ChequeDate")) = dtdbProfile(j).ChequeDate
+                    drNew(Me.dtCapital.Columns("ExpMaintenanceFee")) = dtdbProfile(j).ExpMaintenanceFee
+                    drNew(Me.dtCapital.Columns("ExpWrapFee")) = dtdbProfile(j).ExpWrapFee
+                    drNew(Me.dtCapital.Columns("SettCurr")) = dtdbProfile(j).SettCurr
+                    drNew(Me.dtCapital.Columns("PayCurr")) = dtdbProfile(j).PayCurr
+                    drNew(Me.dtCapital.Columns("Inactive")) = dtdbProfile(j).Inactive
 
                     ' Only FULL withdrawals already at Stock Sold Off get the recomputed balance.
                     ' All other rows keep GrossProceed as their Amount.
@@ -275,11 +275,11 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                             End If
                         Next
 
-                        drNew(dtCapital.Columns("Amount")) = qTovAmtMaster
+                        drNew(Me.dtCapital.Columns("Amount")) = qTovAmtMaster
 
                     End If
 
-                    dtCapital.Rows.Add(drNew)
+                    Me.dtCapital.Rows.Add(drNew)
 
                 Next
 

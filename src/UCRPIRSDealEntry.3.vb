@@ -392,7 +392,7 @@ Partial Public Class UCRPIRSDealEntry
                     ' Takes its inputs from the plain IRS controls at the moment of the call.
                     ' Calling this before those controls are reset builds the table from stale
                     ' values.
-                    IRSDTwithLimit(DTVIRS, txtStockCode.Text.ToString, cmbSettCurr.EditValue, "B", iDateDiff, dtpAccDate.DateTime, False)
+                    FendarenServices.RadarPortFolioService.IRSDTwithLimit(DTVIRS, txtStockCode.Text.ToString, cmbSettCurr.EditValue, "B", iDateDiff, dtpAccDate.DateTime, False)
                     AddNewGridRow(DTVIRS)
 
                 Case "CRS"
@@ -401,7 +401,7 @@ Partial Public Class UCRPIRSDealEntry
                     GetDateDiff(iDateDiff)
                     ' Uses the cross-currency controls, and the same "B" mode and False flag as
                     ' the IRS case.
-                    IRSDTwithLimit(DTCCIRS, txtCStockCode.Text.ToString, cmbCSettCurr.EditValue, "B", iDateDiff, dtpCAccDate.DateTime, False)
+                    FendarenServices.RadarPortFolioService.IRSDTwithLimit(DTCCIRS, txtCStockCode.Text.ToString, cmbCSettCurr.EditValue, "B", iDateDiff, dtpCAccDate.DateTime, False)
                     AddNewGridRow(DTCCIRS)
             End Select
             ' Runs after either case, so the fund code list is refreshed on every table rebuild.

@@ -11,11 +11,6 @@ Imports System.Security.Permissions
 Partial Public Class UCRPMultiPurposeCorpExe
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    ''' <summary>
-    ''' This maps a window handle to the ID of the process that owns it.
-    ''' </summary>
-    Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hWnd As IntPtr, ByRef lpdwProcessId As Integer) As Integer
-
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
 
@@ -87,7 +82,7 @@ Partial Public Class UCRPMultiPurposeCorpExe
 
                         ' The posting goes to the output stock. The source stock's text is passed
                         ' as a reference on the same entry.
-                        FendarenServices.TransactionService.UpdateEqtTransaction(String.Empty, "SZ", sFundCode, OutputStockCode.Text, dtValueDate.DateTime, dblExchangeRate, UnitFaceValue, dblProceed, "N/A", 0, 0, 0, 0, 0, String.Empty, 0, dtSettleDate.DateTime, String.Empty, 0, MemoEditRemarks.Text, FendarenServices.UtilityService.g_dtSysNow(), SecurityManager.CurrentUser.U_ID, True, dtAccDate.DateTime, 0, "", "", "", 0, Gain, dblTaxFreeIncome2, dblExpenses, "", CType("1-Jan-3000", Date), 0, 0, lngHoldBasis, False, 0, 0, 0, 0, 0, 0, 0, 0, 0, CType("1-Jan-3000", Date), "", 0, CmbStock.Text, MasterID, False, "", 0, "", "DF")
+                        FendarenServices.TransactionService.UpdateEqtTransaction(String.Empty, "SZ", sFundCode, OutputStockCode.Text, dtValueDate.DateTime, dblExchangeRate, UnitFaceValue, dblProceed, "N/A", 0, 0, 0, 0, 0, String.Empty, 0, dtSettleDate.DateTime, String.Empty, 0, MemoEditRemarks.Text, FendarenServices.UtilityService.g_dtSysNow(), FendarenServices.SecurityManager.CurrentUser.U_ID, True, dtAccDate.DateTime, 0, "", "", "", 0, Gain, dblTaxFreeIncome2, dblExpenses, "", CType("1-Jan-3000", Date), 0, 0, lngHoldBasis, False, 0, 0, 0, 0, 0, 0, 0, 0, 0, CType("1-Jan-3000", Date), "", 0, CmbStock.Text, MasterID, False, "", 0, "", "DF")
 
                         ' Transfer Cost
                         If chkTransferCost.Checked = True Then
@@ -107,7 +102,7 @@ Partial Public Class UCRPMultiPurposeCorpExe
 
                             ' The reversal is posted against the source stock's key value, not its
                             ' display text.
-                            FendarenServices.TransactionService.UpdateEqtTransaction(String.Empty, "SZ", sFundCode, CStr(CmbStock.EditValue), dtValueDate.DateTime, dblExchangeRate, UnitFaceValue, dblProceed, "N/A", 0, 0, 0, 0, 0, String.Empty, 0, dtSettleDate.DateTime, String.Empty, 0, MemoEditRemarks.Text, FendarenServices.UtilityService.g_dtSysNow(), SecurityManager.CurrentUser.U_ID, True, dtAccDate.DateTime, 0, "", "", "", 0, Gain, dblTaxFreeIncome2, dblExpenses, "", CType("1-Jan-3000", Date), 0, 0, lngHoldBasis, False, 0, 0, 0, 0, 0, 0, 0, 0, 0, CType("1-Jan-3000", Date), "", 0, CmbStock.Text, MasterID, False, "", 0, "", "DF")
+                            FendarenServices.TransactionService.UpdateEqtTransaction(String.Empty, "SZ", sFundCode, CStr(CmbStock.EditValue), dtValueDate.DateTime, dblExchangeRate, UnitFaceValue, dblProceed, "N/A", 0, 0, 0, 0, 0, String.Empty, 0, dtSettleDate.DateTime, String.Empty, 0, MemoEditRemarks.Text, FendarenServices.UtilityService.g_dtSysNow(), FendarenServices.SecurityManager.CurrentUser.U_ID, True, dtAccDate.DateTime, 0, "", "", "", 0, Gain, dblTaxFreeIncome2, dblExpenses, "", CType("1-Jan-3000", Date), 0, 0, lngHoldBasis, False, 0, 0, 0, 0, 0, 0, 0, 0, 0, CType("1-Jan-3000", Date), "", 0, CmbStock.Text, MasterID, False, "", 0, "", "DF")
 
                         End If
                         ' This counts rows, not postings. A row with transfer cost makes two
@@ -181,7 +176,7 @@ Partial Public Class UCRPMultiPurposeCorpExe
                 ' The trade date is used as both the value date and the accounting date. Hold
                 ' basis is fixed at 0 and no master ID is sent. The currency and bank account come
                 ' from the row itself.
-                FendarenServices.TransactionService.UpdateEqtTransaction(String.Empty, "SZ", qFundCode, qStockCode, qTradeDate, qExchangeRate, qOrigPar, qProceed, "N/A", 0, 0, 0, 0, 0, String.Empty, 0, qPayDate, String.Empty, 0, qRemark, FendarenServices.UtilityService.g_dtSysNow(), SecurityManager.CurrentUser.U_ID, True, qTradeDate, 0, "", "", "", 0, qGain, qTaxFreeIncome, qExpenses, "", CType("1-Jan-3000", Date), 0, 0, 0, False, 0, 0, 0, 0, 0, 0, 0, 0, 0, CType("1-Jan-3000", Date), rePortfolioCurrency, 0, CmbStock.Text, "", False, "", 0, "", sBankAccNo)
+                FendarenServices.TransactionService.UpdateEqtTransaction(String.Empty, "SZ", qFundCode, qStockCode, qTradeDate, qExchangeRate, qOrigPar, qProceed, "N/A", 0, 0, 0, 0, 0, String.Empty, 0, qPayDate, String.Empty, 0, qRemark, FendarenServices.UtilityService.g_dtSysNow(), FendarenServices.SecurityManager.CurrentUser.U_ID, True, qTradeDate, 0, "", "", "", 0, qGain, qTaxFreeIncome, qExpenses, "", CType("1-Jan-3000", Date), 0, 0, 0, False, 0, 0, 0, 0, 0, 0, 0, 0, 0, CType("1-Jan-3000", Date), rePortfolioCurrency, 0, CmbStock.Text, "", False, "", 0, "", sBankAccNo)
 
             Next
 

@@ -6,6 +6,14 @@ Partial Public Class UCRPPlacementBatchUpload
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private CasePlacement As Integer = 1
+    ' The four values of CasePlacement (set in rgOffice/rgOmnibus_EditValueChanged): back office
+    ' (auto settle) omnibus and non omnibus, then front office (limit check) omnibus and non omnibus.
+    Private Enum CasePlacementCategory
+        FPM = 1
+        FPE = 2
+        UPS = 3
+        UPE = 4
+    End Enum
     ''' <summary>
     ''' Both business dates are fetched once, when the control is constructed and before
     ''' InitializeComponent runs. They are not refreshed, so a screen left open across a

@@ -361,7 +361,7 @@ Public Class UcRPSODEODScr
         Dim sSODEOD As String = Nothing
         Try
 
-            sSODEOD = ModClientUtility.CheckNothing(RadioGrpProcess)
+            sSODEOD = ModClientUtility.CheckNothing(RadioGrpProcess, "")
 
             If sSODEOD = "SOD" Or sSODEOD = "EOD" Then
                 If v_bLoadGrid Then
@@ -745,7 +745,7 @@ Public Class UcRPSODEODScr
 
                 ' Parameters reach the web viewer as UTF-8 JSON bytes.
                 Dim jsonString As String = Newtonsoft.Json.JsonConvert.SerializeObject(dict)
-                Dim enc As Text.Encoding = New Text.UTF8Encoding()
+                Dim enc As System.Text.Encoding = New System.Text.UTF8Encoding()
                 Dim data() = (enc.GetBytes(jsonString))
 
                 Dim fcr As New FormRRCrystalReportWebViewer(frm.GetRptPath, data)

@@ -27,7 +27,7 @@ Partial Public Class UCRPUTFDealEntryScr
 
                         ' The action code passed is the combo index: 0 save, 1 reverse, 2 cancel.
                         ' The grid's own data source is what gets sent.
-                        If Not EditOrReverseUTFTran(dtSave, deAccBackDated.EditValue, 0, ceReturnUpFrChar.Checked, msgCode, msgDesc) Then
+                        If Not FendarenServiceRef.FendarenServices.RadarUTFService.EditOrReverseUTFTran(dtSave, deAccBackDated.EditValue, 0, ceReturnUpFrChar.Checked, msgCode, msgDesc) Then
                             ' The wait form is closed in every branch before any message box, and
                             ' in the catch.
                             ShowWaitForm(False)
@@ -50,7 +50,7 @@ Partial Public Class UCRPUTFDealEntryScr
                         dtReverse.TableName = "Reverse"
                         dtReverse = gcOrderList.DataSource
 
-                        If Not EditOrReverseUTFTran(dtReverse, deAccBackDated.EditValue, 1, ceReturnUpFrChar.Checked, msgCode, msgDesc) Then
+                        If Not FendarenServiceRef.FendarenServices.RadarUTFService.EditOrReverseUTFTran(dtReverse, deAccBackDated.EditValue, 1, ceReturnUpFrChar.Checked, msgCode, msgDesc) Then
                             ShowWaitForm(False)
                             If msgDesc <> "" Then
                                 MessageBox.Show(msgDesc, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -69,7 +69,7 @@ Partial Public Class UCRPUTFDealEntryScr
                         dtReverse.TableName = "Cancel"
                         dtReverse = gcOrderList.DataSource
 
-                        If Not EditOrReverseUTFTran(dtReverse, deAccBackDated.EditValue, 2, ceReturnUpFrChar.Checked, msgCode, msgDesc) Then
+                        If Not FendarenServiceRef.FendarenServices.RadarUTFService.EditOrReverseUTFTran(dtReverse, deAccBackDated.EditValue, 2, ceReturnUpFrChar.Checked, msgCode, msgDesc) Then
                             ShowWaitForm(False)
                             If msgDesc <> "" Then
                                 MessageBox.Show(msgDesc, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

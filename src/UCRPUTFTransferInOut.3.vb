@@ -493,7 +493,7 @@ Partial Public Class UcRPUTFTransferInOut
 
     End Function
 
-    Private Sub dtpValueDt_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpValueDt_EditValueChanged(sender As Object, e As EventArgs) Handles dtpValueDt.EditValueChanged
         Try
             ' An emptied value date falls back to today's business date before the work-day
             ' lookup.

@@ -43,7 +43,7 @@ Public Class UCRRAutomatedReport
 
 #End Region
 
-    Private Sub BtnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAdd.Click
         Try
             Dim idt_group As DataTable
             Dim idt_nogroup As DataTable
@@ -65,7 +65,7 @@ Public Class UCRRAutomatedReport
         End Try
     End Sub
 
-    Private Sub BtnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRemove.Click
         Try
             Dim idt_group As DataTable
             Dim idt_nogroup As DataTable
@@ -85,7 +85,7 @@ Public Class UCRRAutomatedReport
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
-    Private Sub btnSetParameter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSetParameter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetParameter.Click
 
         ' One modal dialog per chosen entry, in list order; each must close before the next opens.
         ' An empty list opens none.

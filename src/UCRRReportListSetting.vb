@@ -174,7 +174,7 @@ Public Class UCRRReportListSetting
         End Try
     End Sub
 
-    Private Sub btnRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Try
             If MessageBox.Show(MYLanguage.Str_UnsavedDataReplaced, MYLanguage.Str_RefreshConfirmation, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' This reloads the ungrouped list and also resets the right list to empty,

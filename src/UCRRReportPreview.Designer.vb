@@ -70,7 +70,7 @@ Partial Class UCRRReportPreview
 		'
 		Me.btnExport.CheckOnClick = True
 		Me.btnExport.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-		Me.btnExport.Image = My.Resources.Resources.Riskk_Save
+		Me.btnExport.Image = My.Resources.Resources.Fendaren_Save
 		Me.btnExport.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
 		Me.btnExport.ImageTransparentColor = System.Drawing.Color.Magenta
 		Me.btnExport.Name = "btnExport"
@@ -112,7 +112,7 @@ Partial Class UCRRReportPreview
 		'exportCrystalReportBtn
 		'
 		Me.exportCrystalReportBtn.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-		Me.exportCrystalReportBtn.Image = My.Resources.Resources.Riskk_Upload
+		Me.exportCrystalReportBtn.Image = My.Resources.Resources.Fendaren_Upload
 		Me.exportCrystalReportBtn.ImageTransparentColor = System.Drawing.Color.Magenta
 		Me.exportCrystalReportBtn.Name = "exportCrystalReportBtn"
 		Me.exportCrystalReportBtn.Size = New System.Drawing.Size(24, 24)

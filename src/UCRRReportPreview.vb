@@ -34,6 +34,7 @@ Public Class UCRRReportPreview
     Public arrObj() As Object
     Private sRptID, sRptDesc As String
     Private reportFileName As String
+    Friend reportDocument As ReportDocument
 
     ''' <summary>
     ''' Must be set before SetParameter or any toolbar action, since every lookup is keyed on it.

@@ -62,7 +62,7 @@ Public Class UCRRURDataSourceAlias
 
 #Region "Load CMB"
 
-    Private Sub LoadCMB(ByVal v_Obj As Object, Optional ByVal ov_sKey As String = Nothing)
+    Public Sub LoadCMB(ByVal v_Obj As Object, Optional ByVal ov_sKey As String = Nothing)
         Dim oCol As New FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
 
         '*DataSource

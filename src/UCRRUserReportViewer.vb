@@ -49,7 +49,7 @@ Public Class UCRRUserReportViewer
         Dim oSDFGeneral As New FendarenServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable
 
 
-        Dim ods As FendarenServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptTypeRepSDFDataTable
+        Dim ods As FendarenServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable
         Dim oRSUtl = FendarenServices.RadarReportService
 
         ods = oRSUtl.GetReportTemplateByName(v_sRptName)

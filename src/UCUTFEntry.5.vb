@@ -4,6 +4,11 @@ Imports FendarenServiceRef
 Partial Public Class UcUTFEntry
     Inherits DevExpress.XtraEditors.XtraUserControl
 
+    ' The index of RGInvestMode's items ("Amount", "Units"): invest by value is the first.
+    Private Enum InvestModeEnum
+        Value = 0
+    End Enum
+
     Private Sub btnAddToGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddToGrid.Click
         Try
             ' Both validators run because VB's And, unlike AndAlso, evaluates both sides. Each

@@ -1,5 +1,5 @@
 #Region "Imports"
-Imports ObreRo.MainMdl.MYLanguage
+Imports FendarenMultilingual.Class_EN_US
 Imports FendarenServiceRef
 
 Imports System.Net.Mail

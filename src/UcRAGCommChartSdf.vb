@@ -12,7 +12,7 @@ Public Class UcRAGCommChartSdf
 
     Private Sub ApplyUIText()
 
-        Dim currentLanguage As String = MYLanguage
+        Dim currentLanguage As Class_EN_US = MYLanguage
 
     End Sub
 

@@ -436,7 +436,7 @@ Partial Public Class UcRBBondTransaction
                 ' The service result is treated as an amount per 100 of face value and then
                 ' rounded in the settlement currency. For example, 1.25 per 100 on a face value of
                 ' 2,000,000 gives 25,000. CInt throws if the frequency or basis box is empty.
-                calcAccInt.Value = FendarenServices.UtilityService.CurrencyRound(FendarenServices.RadarBondService.GetBndAccrInterest(dtpValueDate.DateTime, dtpLCD.DateTime, dtpNCD.DateTime, CalcCoupon.Value, CInt(txtFrequency.Text), CInt(txtExcelBasis.Text), , , dtpMaturityDt.DateTime, ConvertStrToDate(StrNull2EmptyDate), dtIssueDate) * System.Convert.ToDouble(calcTtlFaceValue.Value) / 100, txtSettCurr.Text)
+                calcAccInt.Value = FendarenServices.UtilityService.CurrencyRound(FendarenServices.RadarBondService.GetBndAccrInterest(dtpValueDate.DateTime, dtpLCD.DateTime, dtpNCD.DateTime, CalcCoupon.Value, CInt(txtFrequency.Text), CInt(txtExcelBasis.Text), 0, 0, dtpMaturityDt.DateTime, ConvertStrToDate(StrNull2EmptyDate), dtIssueDate) * System.Convert.ToDouble(calcTtlFaceValue.Value) / 100, txtSettCurr.Text)
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then

@@ -198,7 +198,7 @@ Partial Public Class UcRBBondTransaction
         End Try
     End Sub
 
-    Private Sub PicRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub PicRefresh_Click(sender As Object, e As EventArgs) Handles PicRefresh.Click
         Try
             If gcBondPurchase.DataSource Is Nothing Then Exit Sub
             Dim pDataTable As DataTable = gcBondPurchase.DataSource

@@ -8,7 +8,7 @@ Imports DevExpress.XtraBars
 Imports ObreRo.CommonUtility
 Imports FendarenBusinessObject.AuditTrailListObject
 Imports DevExpress.XtraEditors
-Imports ObreRo.FendarenServiceRef.FendarenServices
+Imports FendarenServiceRef.FendarenServices
 Imports FendarenBusinessObject
 Imports DevExpress.XtraEditors.DXErrorProvider
 

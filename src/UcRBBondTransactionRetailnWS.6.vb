@@ -34,7 +34,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                 If DTReport.Rows.Count > 0 And DTReport.Columns.Contains("qTrnCode") Then
                     ' In Edit mode the sign comes from the first row that has a fund code. A
                     ' qTrnCode ending in "S" counts as a sell and makes the profit negative.
-                    If Right(DTReport(0)("qTrnCode"), 1) = "S" Then
+                    If Strings.Right(DTReport(0)("qTrnCode"), 1) = "S" Then
                         TextWSProfit.EditValue = dblUnit * -1
                     Else
                         TextWSProfit.EditValue = dblUnit
@@ -54,7 +54,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
 
 #Region "Form subroutine"
 
-    Private Sub PicRefresh_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub PicRefresh_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles PicRefresh.Click
         Try
             If gcBondPurchase.DataSource IsNot Nothing Then
                 Dim sIns As DataTable = gcBondPurchase.DataSource

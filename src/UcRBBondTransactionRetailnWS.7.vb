@@ -26,7 +26,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
         Dim decTotalUnitBuy As Decimal = 0
         decTotalSellUnit = 0
         Dim decOtherFee, decBaseOtherFee As Decimal
-        Dim dr As DataRow, dt As DataTable, llupdate As LoadLookupEdit
+        Dim dr As DataRow, dt As DataTable
         Dim dtFundCycle1 As Date
         Dim decExchRate As Decimal = 0
         decBaseOtherFee = 0

@@ -11,9 +11,6 @@ Imports FendarenServiceRef.RS_LimitEngine
 Partial Public Class UcRCBoCashPlacement
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Public strMsgConfirmSettle, strMsgHdrSettlementConfirmation, strMsgTotal, strMsgSettledSuccessful, strMsgInterestAdjustSuccessful, _
-    strConfirmDelete, strMsgConfirmDeletePlacement As String
-
     Private Sub BtnSettlement_Click(sender As Object, e As System.EventArgs) Handles btnSettlement.Click
         Try
             With GridView1

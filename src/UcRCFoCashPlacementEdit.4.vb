@@ -6,8 +6,6 @@ Imports DevExpress.XtraGrid.Columns
 Partial Public Class UcRCFoCashPlacementEdit
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Dim dtBizDate As Date
-
     Public Sub GridBinding()
         Dim CPCode As String
         Dim FundCode As String

@@ -5,13 +5,13 @@ Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraPrinting
 Imports System.Drawing.Printing
-Imports ObreRo.FendarenServiceRef.RS_DBService
+Imports FendarenServiceRef.RS_DBService
 Imports FendarenOneLib.FendarenClass
 Imports ObreRo.Common
-Imports ObreRo.FendarenServiceRef.RS_Fund
-Imports ObreRo.FendarenServiceRef.RS_LimitEngine
-Imports ObreRo.FendarenServiceRef.RS_CashService
-Imports ObreRo.FendarenServiceRef.RS_RadarCash
+Imports FendarenServiceRef.RS_Fund
+Imports FendarenServiceRef.RS_LimitEngine
+Imports FendarenServiceRef.RS_CashService
+Imports FendarenServiceRef.RS_RadarCash
 Imports System.Math
 Imports DevExpress.Utils
 Imports DevExpress.Utils.Menu
@@ -38,12 +38,6 @@ Partial Public Class UcRCFoCashPlacementEdit
 
 #Region "Initialization"
 
-    ''' <summary>
-    ''' Both business dates hold DateTime.MinValue until assigned, so any comparison made before
-    ''' they are set sees the earliest possible date.
-    ''' </summary>
-    Dim dtBizDate As DateTime
-    Dim dtLstBizDate As DateTime
     ''' <summary>
     ''' Starts as False until set.
     ''' </summary>

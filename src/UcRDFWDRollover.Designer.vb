@@ -819,7 +819,7 @@ Partial Class UcRDFWDRollover
         '
         Me.btnClear.AccessibleRole = System.Windows.Forms.AccessibleRole.None
         Me.btnClear.Dock = System.Windows.Forms.DockStyle.Right
-        Me.btnClear.ImageOptions.Image = My.Resources.Resources.Riskk_Clear
+        Me.btnClear.ImageOptions.Image = My.Resources.Resources.Fendaren_Clear
         Me.btnClear.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.btnClear.Location = New System.Drawing.Point(835, 2)
         Me.btnClear.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)

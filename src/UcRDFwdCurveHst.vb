@@ -515,7 +515,7 @@ Public Class UcRDFwdCurveHst
     ''' </summary>
     Private Sub GridView1_ValidatingEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridView1.ValidatingEditor
         Dim view As ColumnView = CType(sender, ColumnView)
-        Dim colTenorItemID As GridColumn = view.Columns("GC")
+        Dim colTenorItemID As DevExpress.XtraGrid.Columns.GridColumn = view.Columns("GC")
         Dim dt As DataTable = gvFwdCurveHst.DataSource
         Try
 

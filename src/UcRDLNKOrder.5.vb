@@ -21,7 +21,7 @@ Partial Public Class UcRDLNKOrder
 
                 ' The last done price is asked for once, before any row is sent.
                 Dim frm As New FormInstructionLastDonePrice
-                frm.set_ProductType("DCI")
+                frm.ProductType = "DCI"
                 frm.ShowDialog()
                 Dim iLastDonePrice = frm.Get_Result()
 

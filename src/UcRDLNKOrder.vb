@@ -81,12 +81,12 @@ Partial Public Class UcRDLNKOrder
     Dim sQuoteCurr As String
     Dim sMode As String
     Dim dTotalOrder As Double
-    Dim sGlobalCurrency As String
-    Dim sGlobalCountryCode As String
+    Dim sGlobalCurrency As String = FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("GlobalCurrency")
+    Dim sGlobalCountryCode As String = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAACurrencySdf", "qCurrencyCode", sGlobalCurrency, "")
     Dim sPending As String
     Dim sUploaded As String
     Dim sFailed As String
     Dim sDerType As String
-    Dim sTrnCode As String
+    Dim sTrnCode As String = "LP"
     Dim sCol As String
 End Class

@@ -38,7 +38,7 @@ Partial Class UcRLBorrowerSdf
         '
         'ToolStripButton1
         '
-        Me.ToolStripButton1.Image = My.Resources.Resources.Riskk_Search
+        Me.ToolStripButton1.Image = My.Resources.Resources.Fendaren_Search
         Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton1.Name = "ToolStripButton1"
         Me.ToolStripButton1.Size = New System.Drawing.Size(62, 22)

@@ -57,7 +57,7 @@ Public Class UcRPBDashBoard
         Dim ColPcm As New DataColumn("PCM", GetType(System.String))
         DtDashBoard.Columns.Add(ColPcm)
 
-        Dim dt As FendarenServiceRef.RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnDataTable = GetFoAAAInstructionTrnByStatus()
+        Dim dt As FendarenServiceRef.RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnDataTable = FendarenServices.RadarPortFolioService.GetFoAAAInstructionTrnByStatus()
         If dt.Rows.Count > 0 Then
             For i As Int32 = 0 To dt.Rows.Count - 1
                 Dim row As DataRow = DtDashBoard.NewRow
@@ -75,10 +75,10 @@ Public Class UcRPBDashBoard
                 row("TrnCode") = dt(i).qTrnCode
                 ' The cell reads as code, " - ", then name. The same pattern is used for the
                 ' security.
-                row("FundCode") = dt(i).qFundCode + " - " + GetDesc("FundName", "aaAAAFundSdf", "qFundCode", dt(i).qFundCode, "")
-                row("StockCode") = dt(i).qStockCode + " - " + GetDesc("StockName", "aaAAASecuritySdf", "qStockCode", dt(i).qStockCode, "")
+                row("FundCode") = dt(i).qFundCode + " - " + FendarenServices.UtilityService.GetDesc("FundName", "aaAAAFundSdf", "qFundCode", dt(i).qFundCode, "")
+                row("StockCode") = dt(i).qStockCode + " - " + FendarenServices.UtilityService.GetDesc("StockName", "aaAAASecuritySdf", "qStockCode", dt(i).qStockCode, "")
                 row("Quantity") = dt(i).Unit
-                row("Currency") = GetDesc("StockCurrency", "aaAAASecuritySdf", "qStockCode", dt(i).qStockCode, "")
+                row("Currency") = FendarenServices.UtilityService.GetDesc("StockCurrency", "aaAAASecuritySdf", "qStockCode", dt(i).qStockCode, "")
                 row("CP") = dt(i).qCPCode
                 ' General rows have no price, allocation, coupon or proceeds data, so they show
                 ' zero.
@@ -93,7 +93,7 @@ Public Class UcRPBDashBoard
             Next
         End If
 
-        Dim dtEquity As FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoEqtPositionTrn_InstructionDataTable = GetFoEqtPositionTrn_Instruction()
+        Dim dtEquity As FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoEqtPositionTrn_InstructionDataTable = FendarenServices.RadarStockService.GetFoEqtPositionTrn_Instruction()
         If dtEquity.Rows.Count > 0 Then
             For i As Int32 = 0 To dtEquity.Rows.Count - 1
                 Dim row As DataRow = DtDashBoard.NewRow
@@ -106,9 +106,9 @@ Public Class UcRPBDashBoard
                     row("TrnCode") = "SELL"
                 End If
 
-                row("FundCode") = dtEquity(i).qFundCode + " - " + GetDesc("FundName", "aaAAAFundSdf", "qFundCode", dtEquity(i).qFundCode, "")
-                row("StockCode") = dtEquity(i).qStockCode + " - " + GetDesc("StockName", "aaAAASecuritySdf", "qStockCode", dtEquity(i).qStockCode, "")
-                row("Currency") = GetDesc("StockCurrency", "aaAAASecuritySdf", "qStockCode", dtEquity(i).qStockCode, "")
+                row("FundCode") = dtEquity(i).qFundCode + " - " + FendarenServices.UtilityService.GetDesc("FundName", "aaAAAFundSdf", "qFundCode", dtEquity(i).qFundCode, "")
+                row("StockCode") = dtEquity(i).qStockCode + " - " + FendarenServices.UtilityService.GetDesc("StockName", "aaAAASecuritySdf", "qStockCode", dtEquity(i).qStockCode, "")
+                row("Currency") = FendarenServices.UtilityService.GetDesc("StockCurrency", "aaAAASecuritySdf", "qStockCode", dtEquity(i).qStockCode, "")
                 row("CP") = dtEquity(i).qCPCode
                 row("OrderPrice") = dtEquity(i).OrderPrice
                 row("AlloPrice") = dtEquity(i).AlloPrice
@@ -123,7 +123,7 @@ Public Class UcRPBDashBoard
             Next
         End If
 
-        Dim DtList As FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoBndPositionTrn_InstructionDataTable = GetFoBndPositionTrn_Instruction()
+        Dim DtList As FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoBndPositionTrn_InstructionDataTable = FendarenServices.RadarStockService.GetFoBndPositionTrn_Instruction()
         If DtList.Rows.Count > 0 Then
             For i As Int32 = 0 To DtList.Rows.Count - 1
                 Dim row As DataRow = DtDashBoard.NewRow
@@ -142,10 +142,10 @@ Public Class UcRPBDashBoard
                     row("TrnCode") = "SELL"
                 End If
 
-                row("FundCode") = DtList(i).qFundCode + " - " + GetDesc("FundName", "aaAAAFundSdf", "qFundCode", DtList(i).qFundCode, "")
-                row("StockCode") = DtList(i).qStockCode + " - " + GetDesc("StockName", "aaAAASecuritySdf", "qStockCode", DtList(i).qStockCode, "")
+                row("FundCode") = DtList(i).qFundCode + " - " + FendarenServices.UtilityService.GetDesc("FundName", "aaAAAFundSdf", "qFundCode", DtList(i).qFundCode, "")
+                row("StockCode") = DtList(i).qStockCode + " - " + FendarenServices.UtilityService.GetDesc("StockName", "aaAAASecuritySdf", "qStockCode", DtList(i).qStockCode, "")
                 row("Quantity") = DtList(i).Unit
-                row("Currency") = GetDesc("StockCurrency", "aaAAASecuritySdf", "qStockCode", DtList(i).qStockCode, "")
+                row("Currency") = FendarenServices.UtilityService.GetDesc("StockCurrency", "aaAAASecuritySdf", "qStockCode", DtList(i).qStockCode, "")
                 row("CP") = DtList(i).qCPCode
                 ' For bonds, Order Price shows the minimum order price, and Allo Qty shows the
                 ' face value.

@@ -306,7 +306,7 @@ Partial Public Class UcRPBNDEarlyMaturity
         End Try
     End Sub
 
-    Private Sub chkImpairment_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkImpairment_CheckedChanged(sender As Object, e As EventArgs) Handles chkImpairment.CheckedChanged
         Try
             Me.InitValue(True)
         Catch ex As Exception

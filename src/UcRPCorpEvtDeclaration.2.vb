@@ -75,7 +75,9 @@ Partial Public Class UcRPCorpEvtDeclaration
         ' before it runs.
         AddHandler CmbExchange.ButtonPressed, AddressOf CmbControl_ButtonPressed
         AddHandler CmbExchange.ProcessNewValue, AddressOf CmbControl_ProcessNewValue
+        AddHandler CmbExchange.Spin, AddressOf CmbControl_Spin
         AddHandler CmbCurr.ButtonPressed, AddressOf CmbControl_ButtonPressed
         AddHandler CmbCurr.ProcessNewValue, AddressOf CmbControl_ProcessNewValue
+        AddHandler CmbCurr.Spin, AddressOf CmbControl_Spin
     End Sub
 End Class

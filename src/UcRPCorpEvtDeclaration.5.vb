@@ -48,9 +48,9 @@ Partial Public Class UcRPCorpEvtDeclaration
     End Sub
 
     Private Sub LoadCurCorpGrid()
-        Dim dt As DsProGenBo.pBoAAAPositionMstHstSelectCurCorpDataTable
+        Dim dt As RS_Transaction.DsProGenBo.pBoAAAPositionMstHstSelectCurCorpDataTable
         Try
-            dt = New DsProGenBo.pBoAAAPositionMstHstSelectCurCorpDataTable
+            dt = New RS_Transaction.DsProGenBo.pBoAAAPositionMstHstSelectCurCorpDataTable
             Dim bGetCurCorp As Boolean
             Dim dtExDate_CurCorpGrid As Date
             ' Index 0 uses the last business day before the ex date (T-1). Any other index uses
@@ -252,7 +252,7 @@ Partial Public Class UcRPCorpEvtDeclaration
                                     ' must match the qMasterID built for new rows below, or every
                                     ' save would create a fresh row.
                                     dtAddFreezeUnit = FendarenServiceRef.FendarenServices.RadarPortFolioService.GetBonusFreezeTrnByMasterID(BandedGridViewAfCorp.GetRowCellValue(rwCount, gcAfCorpFundCode) & "*" & sTempCustodyCode)
-                                    Dim drAddFreezeUnit As DsProEqtBo.aaEqtBonusFreezeUnitTrnRow
+                                    Dim drAddFreezeUnit As RS_RadarPortFolio.DsProEqtBo.aaEqtBonusFreezeUnitTrnRow
                                     ' An existing freeze row for this fund and stock is topped up
                                     ' and its FreezeDate moved to the ex date. A new row is built
                                     ' only when none exists.
@@ -275,8 +275,8 @@ Partial Public Class UcRPCorpEvtDeclaration
                                         drAddFreezeUnit.KeyinDate = DateTime.Now
                                         dtAddFreezeUnit.Rows.Add(drAddFreezeUnit)
                                     End If
-                                    Dim dtFreezeTrnLog As New DsProEqtBo.aaEqtFreezeTrnLogDataTable
-                                    Dim drFreezeTrnLog As DsProEqtBo.aaEqtFreezeTrnLogRow = dtFreezeTrnLog.NewaaEqtFreezeTrnLogRow
+                                    Dim dtFreezeTrnLog As New RS_RadarPortFolio.DsProEqtBo.aaEqtFreezeTrnLogDataTable
+                                    Dim drFreezeTrnLog As RS_RadarPortFolio.DsProEqtBo.aaEqtFreezeTrnLogRow = dtFreezeTrnLog.NewaaEqtFreezeTrnLogRow
                                     drFreezeTrnLog.qFundCode = dtAddFreezeUnit(0).qFundCode
                                     drFreezeTrnLog.qStockCode = dtAddFreezeUnit(0).qStockCode
                                     drFreezeTrnLog.ActionDate = dtAddFreezeUnit(0).FreezeDate

@@ -141,7 +141,7 @@ Partial Public Class UcRPCorpEvtDeclaration
                     End If
                 End If
 
-                Dim dsSetting As New dsSDFGeneral.GeneralLookUpDataTable
+                Dim dsSetting As New RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
                 ' The temporary copy is saved only when the setting row exists and its value reads
                 ' TRUE, in any letter case. A missing row means no copy is saved.
                 dsSetting = FendarenServices.UtilityService.GetLookUpData("S_Value", "_Setting", Nothing, "S_Name = 'SaveTmpCorpEvtDeclare'", Nothing, Nothing)

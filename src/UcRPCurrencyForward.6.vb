@@ -46,7 +46,7 @@ Partial Public Class UcRPCurrencyForward
     End Sub
 
     Private Sub GridView1_CustomDrawFooter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectCustomDrawEventArgs) Handles GridView1.CustomDrawFooter
-        Dim br As Drawing.Brush = e.Cache.GetGradientBrush(e.Bounds, Color.LightSkyBlue, _
+        Dim br As System.Drawing.Brush = e.Cache.GetGradientBrush(e.Bounds, Color.LightSkyBlue, _
                                                    Color.AliceBlue, _
                                                    Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(br, e.Bounds)

@@ -25,7 +25,7 @@ Partial Public Class UcRPCurrencyForward
 
             ' The group ID is taken once per save, so every row written by this call shares it.
             If sGroupID = "" Then
-                sGroupID = GetFendarenRunNo("FWG")
+                sGroupID = FendarenServices.UtilityService.GetFendarenRunNo("FWG")
             End If
 
             If GridView1.RowCount > 0 Then
@@ -65,7 +65,7 @@ Partial Public Class UcRPCurrencyForward
 
                             If PlacementDT.Rows.Count = 0 Then
                                 r_FoCurTrn = PlacementDT.NewFoCurOrderTrnRow()
-                                r_FoCurTrn.qCurTrnID = GetFendarenRunNo("FWD")
+                                r_FoCurTrn.qCurTrnID = FendarenServices.UtilityService.GetFendarenRunNo("FWD")
                                 ' New rows get a far-future OrderKeyInDate and an empty
                                 ' OrderKeyInBy. Existing rows keep the values they already have.
                                 r_FoCurTrn.OrderKeyInDate = ConvertStrToDate("1-jan-3000")

@@ -1,8 +1,8 @@
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
-Imports ObreRo.FendarenServiceRef
+Imports FendarenServiceRef
 Imports System.Xml.Serialization
-Imports ObreRo.FendarenServiceRef.FendarenServices
+Imports FendarenServiceRef.FendarenServices
 Imports DevExpress.Spreadsheet
 Imports DevExpress.XtraGrid.Columns
 Imports System.Data.OleDb
@@ -80,7 +80,7 @@ Partial Public Class UcRPCurrencyForward
 
             ' The local business date is the lower bound for the trade, settlement, maturity and
             ' fixing dates. A date equal to it is accepted.
-            dtCurDate = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(BoBizDateCurrenCy.BizDateLocal, 0)
+            dtCurDate = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(FendarenServiceRef.BoBizDateCurrenCy.BizDateLocal, 0)
             szErrMsg = ""
 
 
@@ -89,7 +89,7 @@ Partial Public Class UcRPCurrencyForward
 
             iRowCount = GetMaxRecord(xlWorkBook.Sheets(szSheetName))
             FormWaiting.Show()
-            FormWaiting.UpdateProgressBar("Loading", 0)
+            FormWaiting.UpdateProgressBar("Loading", 0, False)
 
             ' Row 2 holds the column headers quoted in every message, and data starts at row 3. An
             ' empty header cell makes ToString throw, which ends validation in the catch block.
@@ -314,7 +314,7 @@ Partial Public Class UcRPCurrencyForward
                 ' of 200 gives 22.5. The 2-place rounding keeps the fraction, and the Integer
                 ' assignment then rounds to even, giving 22.
                 iGetProcent = Math.Round((i / iRowCount) * 90, 2, MidpointRounding.AwayFromZero)
-                FormWaiting.UpdateProgressBar("Loading", iGetProcent)
+                FormWaiting.UpdateProgressBar("Loading", iGetProcent, False)
 
             Next
 
@@ -332,7 +332,7 @@ Partial Public Class UcRPCurrencyForward
 
             End If
 
-            FormWaiting.UpdateProgressBar("Done", 100)
+            FormWaiting.UpdateProgressBar("Done", 100, False)
             FormWaiting.Close()
 
             ' Turning alerts off stops Excel asking to save the cells changed above when the

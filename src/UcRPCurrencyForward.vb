@@ -52,10 +52,8 @@ Partial Public Class UcRPCurrencyForward
     ''' decimal sum. Round before comparing it with an entered amount.
     ''' </summary>
     Dim dTotalAmt As Double
-    Dim strLoading As String, strReady As String, strFailCreateStockSecurity As String, strScreenCleared As String,
-        hdrDone As String,
-        strMsgConfirmDelete As String,
-        strConfirmDelete As String
+    Dim strScreenCleared As String,
+        hdrDone As String
 
 
     ''' <summary>
@@ -64,10 +62,4 @@ Partial Public Class UcRPCurrencyForward
     ''' of zero means hWnd was not a valid window.
     ''' </summary>
     Public Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hWnd As IntPtr, ByRef lpdwProcessId As Integer) As Integer
-    ''' <summary>
-    ''' Public, unlike the Dim message strings above, so other classes can read or overwrite this
-    ''' text.
-    ''' </summary>
-    Public strMsgDataValidationFail As String,
-    strMsgHdrDataValidationFail As String
 End Class

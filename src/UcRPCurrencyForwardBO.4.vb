@@ -110,12 +110,12 @@ Partial Public Class UcRPCurrencyForwardBO
                             ' 1.2525; with reference 1.2400 and face 100,000, settled is 0.0125 ×
                             ' 100,000 = 1,250.
                             decFwdPrice = Math.Round(CalcFwdPtClient.Value + CalcExRateClient.Value, 8, MidpointRounding.AwayFromZero)
-                            dbSettledAmt = CurrencyRound(((decFwdPrice - CalcListRefPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                            dbSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPrice - CalcListRefPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                         Else
                             ' Inverted path: forward price is points plus 1/rate, with no 8-place
                             ' rounding. For example, rate 2 gives 0.5 plus points.
                             decFwdPrice = CalcFwdPtClient.Value + (1 / CalcExRateClient.Value)
-                            dbSettledAmt = CurrencyRound(((decFwdPrice - (1 / CalcListRefPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                            dbSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPrice - (1 / CalcListRefPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                         End If
 
                         CalcSettledAmt.Value = dbSettledAmt
@@ -125,7 +125,7 @@ Partial Public Class UcRPCurrencyForwardBO
                             ' WS profit is (reference − WS price) × face. For example, 1.2400 −
                             ' 1.2380 on 100,000 gives 200. It is only worked out when bWSFlag is
                             ' set.
-                            dbWSProfit = CurrencyRound(((CalcListRefPrice.Value - CalcListWSPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                            dbWSProfit = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((CalcListRefPrice.Value - CalcListWSPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                             CalcWSProfit.Value = dbWSProfit
                         End If
                     End If
@@ -147,16 +147,16 @@ Partial Public Class UcRPCurrencyForwardBO
                             If cmbHedgeCurr.Text = strHedgCurr Then
                                 decFwdPoint = Math.Round(CalcFwdPointBnk.Value + CalcExRateBnk.Value, 8, MidpointRounding.AwayFromZero)
 
-                                dbSettleBnkAmt = CurrencyRound(((decFwdPoint - CalcListWSPrice.Value) * sender.Value), cmbSettledCurr.EditValue)
+                                dbSettleBnkAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPoint - CalcListWSPrice.Value) * sender.Value), cmbSettledCurr.EditValue)
                             Else
                                 decFwdPoint = CalcFwdPointBnk.Value + (1 / CalcExRateBnk.Value)
 
-                                dbSettleBnkAmt = CurrencyRound(((decFwdPoint - (1 / CalcListWSPrice.Value)) * sender.Value), cmbSettledCurr.EditValue)
+                                dbSettleBnkAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPoint - (1 / CalcListWSPrice.Value)) * sender.Value), cmbSettledCurr.EditValue)
                             End If
 
                             CalcSettleBnkAmt.Value = dbSettleBnkAmt
 
-                            dbWSProfit = CurrencyRound(((CalcListRefPrice.Value - CalcListWSPrice.Value) * sender.Value), cmbSettledCurr.EditValue)
+                            dbWSProfit = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((CalcListRefPrice.Value - CalcListWSPrice.Value) * sender.Value), cmbSettledCurr.EditValue)
                             CalcWSProfit.Value = dbWSProfit
                         End If
                     End If
@@ -165,10 +165,10 @@ Partial Public Class UcRPCurrencyForwardBO
                     If sender.Value <> 0 And CalcExRateClient.Value <> 0 Then
                         If cmbHedgeCurr.Text = strHedgCurr Then
                             decFwdPrice = Math.Round(CalcFwdPtClient.Value + CalcExRateClient.Value, 8, MidpointRounding.AwayFromZero)
-                            dbSettledAmt = CurrencyRound(((decFwdPrice - CalcListRefPrice.Value) * sender.Value), cmbSettledCurr.EditValue)
+                            dbSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPrice - CalcListRefPrice.Value) * sender.Value), cmbSettledCurr.EditValue)
                         Else
                             decFwdPrice = CalcFwdPtClient.Value + (1 / CalcExRateClient.Value)
-                            dbSettledAmt = CurrencyRound(((decFwdPrice - (1 / CalcListRefPrice.Value)) * sender.Value), cmbSettledCurr.EditValue)
+                            dbSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPrice - (1 / CalcListRefPrice.Value)) * sender.Value), cmbSettledCurr.EditValue)
                         End If
                         CalcSettledAmt.Value = dbSettledAmt
                     End If
@@ -192,20 +192,20 @@ Partial Public Class UcRPCurrencyForwardBO
                         If sender.Value <> 0 And CalcExRateBnk.Value <> 0 Then
                             If cmbHedgeCurr.Text = strHedgCurr Then
                                 decFwdPoint = Math.Round(CalcFwdPointBnk.Value + sender.value, 8, MidpointRounding.AwayFromZero)
-                                dbSettleBnkAmt = CurrencyRound(((decFwdPoint - CalcListWSPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                                dbSettleBnkAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPoint - CalcListWSPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                                 decFwdPrice = Math.Round(CalcFwdPtClient.Value + CalcExRateClient.Value, 8, MidpointRounding.AwayFromZero)
-                                dbSettledAmt = CurrencyRound(((decFwdPrice - CalcListRefPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                                dbSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPrice - CalcListRefPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                             Else
                                 decFwdPoint = CalcFwdPointBnk.Value + (1 / sender.Value)
-                                dbSettleBnkAmt = CurrencyRound(((decFwdPoint - (1 / CalcListWSPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                                dbSettleBnkAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPoint - (1 / CalcListWSPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                                 decFwdPrice = CalcFwdPtClient.Value + (1 / CalcExRateClient.Value)
-                                dbSettledAmt = CurrencyRound(((decFwdPrice - (1 / CalcListRefPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                                dbSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPrice - (1 / CalcListRefPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                             End If
                             CalcSettledAmt.Value = dbSettledAmt
                             CalcSettleBnkAmt.Value = dbSettleBnkAmt
 
                             'WS Profit
-                            dbWSProfit = CurrencyRound(((CalcListRefPrice.Value - CalcListWSPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                            dbWSProfit = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((CalcListRefPrice.Value - CalcListWSPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
                             CalcWSProfit.Value = dbWSProfit
                         End If
                     End If
@@ -225,20 +225,20 @@ Partial Public Class UcRPCurrencyForwardBO
                         If cmbHedgeCurr.Text = strHedgCurr Then
                             ' Reference amount is the negated reference price times face. For
                             ' example, 1.24 × 100,000 gives −124,000.
-                            dbRefSettledAmt = CurrencyRound(((-CalcListRefPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                            dbRefSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((-CalcListRefPrice.Value) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
 
                             'SetTlk66-CloseAmt  > (Val(CalcFwdPtClient) + Val(CalcExRateClient)) * Val(CalcFaceValue)
                             If CalcExRateClient.Value <> 0 Then
                                 decFwdPrice = Math.Round(CalcFwdPtClient.Value + CalcExRateClient.Value, 8, MidpointRounding.AwayFromZero)
-                                dbCloseRefSettledAmt = CurrencyRound(decFwdPrice * CalcFaceValue.Value, cmbSettledCurr.EditValue)
+                                dbCloseRefSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(decFwdPrice * CalcFaceValue.Value, cmbSettledCurr.EditValue)
                             End If
                         Else
 
-                            dbRefSettledAmt = CurrencyRound(((-(1 / CalcListRefPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
+                            dbRefSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((-(1 / CalcListRefPrice.Value)) * CalcFaceValue.Value), cmbSettledCurr.EditValue)
 
                             If CalcExRateClient.Value <> 0 Then
                                 decFwdPrice = CalcFwdPtClient.Value + (1 / CalcExRateClient.Value)
-                                dbCloseRefSettledAmt = CurrencyRound(decFwdPrice * CalcFaceValue.Value, cmbSettledCurr.EditValue)
+                                dbCloseRefSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(decFwdPrice * CalcFaceValue.Value, cmbSettledCurr.EditValue)
                             End If
 
                         End If

@@ -55,6 +55,102 @@ Partial Public Class UcRPDEVDealEntryScr
 
     End Sub
 
+    ''' <summary>
+    ''' Shared by the Add buttons; sender.Tag names the tab. The row is added only when the fund,
+    ''' the broker and that tab's fields pass their checks and a stock is selected.
+    ''' </summary>
+    Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnCFAdd.Click, btnFAAdd.Click, btnLNAdd.Click, btnOPAdd.Click, btnRSAdd.Click
+        Try
+            If DxGeneral.Validate() And GetValue(sender.Tag, "Validate").Validate() Then
+                If GetValue(sender.Tag, "StockCode").ItemIndex > -1 Then
+                    CalcValue(sender.Tag)
+                    UpdateGrid(sender.Tag, "ADD")
+                End If
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shared by the Clear buttons and called by Init with Nothing as e. Empties the stock, prices
+    ''' and fees of the tab named by sender.Tag and the computed totals.
+    ''' </summary>
+    Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnCFClear.Click, btnFAClear.Click, btnLNClear.Click, btnOPClear.Click, btnRSClear.Click
+        Try
+            Dim sDerType As String = sender.Tag
+            ' The stock goes first, so the fee handlers below find no stock and skip CalcValue.
+            GetValue(sDerType, "StockCode").Properties.DataSource = Nothing
+            GetValue(sDerType, "StockCode").EditValue = Nothing
+            For Each sItem As String In {"UnitFaceValue", "CostPrice", "OpenPrice", "Brokerage", "ClearingFee", "StampDuty", "CustodianFee", "WSPrice", "WSProfit"}
+                GetValue(sDerType, sItem).EditValue = 0
+            Next
+            GetValue(sDerType, "ExRate").EditValue = 1
+            CalcCost.EditValue = 0 : CalcGross.EditValue = 0 : CalcNet.EditValue = 0
+            txtTrnID.EditValue = "" : txtMasterBuyID.EditValue = ""
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnCFSearch.Click, btnFASearch.Click, btnLNSearch.Click, btnOPSearch.Click, btnRSSearch.Click
+        Try
+            ' The fund, stock, transaction code and trade date entered on the tab narrow the search.
+            UpdateGrid(sender.Tag, "SEARCH")
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A price, rate, face value or fee changed: cost, gross and net are worked out again for the
+    ''' tab named by sender.Tag, once a stock is selected there.
+    ''' </summary>
+    Private Sub CalcFee_EditValueChanged(sender As Object, e As EventArgs) Handles _
+    CalcCFBrokerage.EditValueChanged, CalcCFClearingFee.EditValueChanged, CalcCFCostPrice.EditValueChanged, CalcCFCustodianFeeCC.EditValueChanged, CalcCFExRate.EditValueChanged, CalcCFStampDuty.EditValueChanged, _
+    CalcFABrokerage.EditValueChanged, CalcFAClearing.EditValueChanged, CalcFACostPrice.EditValueChanged, CalcFACust.EditValueChanged, CalcFAExRate.EditValueChanged, CalcFAStamp.EditValueChanged, calcFAUnitFaceValue.EditValueChanged, _
+    CalcLNBrokerage.EditValueChanged, CalcLNClearing.EditValueChanged, CalcLNCostPrice.EditValueChanged, CalcLNCustodian.EditValueChanged, CalcLNStamp.EditValueChanged, CalcLNUnitFaceValue.EditValueChanged, _
+    CalcOPBrokerage.EditValueChanged, CalcOPClearing.EditValueChanged, CalcOPCustodian.EditValueChanged, CalcOPExRate.EditValueChanged, CalcOPStamp.EditValueChanged, _
+    CalcRSFixRate.EditValueChanged, CalcRSFloatRate.EditValueChanged, CalcRSUnitFaceValue.EditValueChanged
+        Try
+            If GetValue(sender.Tag, "StockCode").ItemIndex > -1 Then
+                CalcValue(sender.Tag)
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' LoadCMB lists securities for an opening code and held positions for a closing one, so a new
+    ''' transaction code drops the stock chosen from the other list.
+    ''' </summary>
+    Private Sub RadioTrnCode_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RadioCFTrnCode.SelectedIndexChanged, RadioFATrnCode.SelectedIndexChanged, _
+                                                                                          RadioLNTrnCode.SelectedIndexChanged, RadioOPTrnCode.SelectedIndexChanged, RadioRSTrnCode.SelectedIndexChanged
+        Try
+            GetValue(sender.Tag, "StockCode").Properties.DataSource = Nothing
+            GetValue(sender.Tag, "StockCode").EditValue = Nothing
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A disabled fund or broker lookup can't be corrected by the user, so its error mark goes; once
+    ''' enabled again it is checked again.
+    ''' </summary>
+    Private Sub cmbHeader_EnabledChanged(sender As Object, e As EventArgs) Handles cmbFundCode.EnabledChanged, cmbBrokerCode.EnabledChanged
+        Try
+            If sender.Enabled Then
+                DxGeneral.Validate(sender)
+            Else
+                DxGeneral.RemoveControlError(sender)
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
     Private Sub dtpTradeDate_EditValueChanged(sender As Object, e As EventArgs) Handles dtpTradeDate.EditValueChanged
         Try
             ' Any change to the trade date overwrites settlement and accounting dates, including

@@ -46,7 +46,7 @@ Partial Public Class UcRPDEVDealEntryScr
                 ' Long costs are negative. For example, face 10 at price 100 long gives -1000,
                 ' then the fees are taken off. Fees are subtracted after rounding, so they are not
                 ' rounded. Gross and net equal cost because the fees are already in it.
-                dCost = CurrencyRound(dUnitFaceValue * -dCostPrice * iLS, sCurrencyCode) - dBrokerage - dClearingFee - dStampDuty - dLevy
+                dCost = FendarenServices.UtilityService.CurrencyRound(dUnitFaceValue * -dCostPrice * iLS, sCurrencyCode) - dBrokerage - dClearingFee - dStampDuty - dLevy
                 dGross = dCost
                 dNet = dGross
 
@@ -54,7 +54,7 @@ Partial Public Class UcRPDEVDealEntryScr
                 iLS = IIf(GetValue(v_sDerType, "LongShort").EditValue = "L", 1, -1) '"L" then 1 else -1
                 ' Same as DF, scaled by the price multiple. For example, face 2 at price 5 with
                 ' multiple 100 long gives -1000.
-                dCost = CurrencyRound(dUnitFaceValue * -dCostPrice * iLS * CDbl(DT_StockDetail(0)("fPriceMultiple")), sCurrencyCode) - dBrokerage - dClearingFee - dStampDuty - dLevy
+                dCost = FendarenServices.UtilityService.CurrencyRound(dUnitFaceValue * -dCostPrice * iLS * CDbl(DT_StockDetail(0)("fPriceMultiple")), sCurrencyCode) - dBrokerage - dClearingFee - dStampDuty - dLevy
                 dGross = dCost
                 dNet = dGross
 
@@ -71,14 +71,14 @@ Partial Public Class UcRPDEVDealEntryScr
                         dCost = dBrokerage + dClearingFee + dStampDuty + dLevy
                         ' For example, face 10 opened at 100 and closed at 105 with multiple 1 and
                         ' a positive sign gives gross 50. Net is gross less the fees.
-                        dGross = CurrencyRound(dUnitFaceValue * (dCostPrice - dOpenPrice) * CDbl(DT_StockDetail(0)("fPriceMultiple")) * CInt(IIf(sCostSC < 0, -1, 1)), sCurrencyCode)
+                        dGross = FendarenServices.UtilityService.CurrencyRound(dUnitFaceValue * (dCostPrice - dOpenPrice) * CDbl(DT_StockDetail(0)("fPriceMultiple")) * CInt(IIf(sCostSC < 0, -1, 1)), sCurrencyCode)
                         dNet = dGross - dCost
 
                     Else
                         dCost = dBrokerage + dClearingFee + dStampDuty + dLevy
                         ' Multiplying by the sign of the entered face value makes gross use its
                         ' absolute size.
-                        dGross = CurrencyRound(dUnitFaceValue * (dCostPrice - dOpenPrice) * CDbl(DT_StockDetail(0)("fPriceMultiple")) * CInt(IIf(dUnitFaceValue < 0, -1, 1)), sCurrencyCode)
+                        dGross = FendarenServices.UtilityService.CurrencyRound(dUnitFaceValue * (dCostPrice - dOpenPrice) * CDbl(DT_StockDetail(0)("fPriceMultiple")) * CInt(IIf(dUnitFaceValue < 0, -1, 1)), sCurrencyCode)
                         dNet = dGross - dCost
 
                     End If
@@ -121,7 +121,7 @@ Partial Public Class UcRPDEVDealEntryScr
                     ' The next coupon date is the accrual date plus 12/iFrecuency months, moved to
                     ' a working day for the country. A frequency of 2 gives 6 months, and 4 gives
                     ' 3 months.
-                    dtNCD = GetWorkDay(DateAdd(DateInterval.Month, 12 / iFrecuency, dtLCD), 0, DT_StockDetail(0)("qCountryID"))
+                    dtNCD = FendarenServices.UtilityService.GetWorkDay(DateAdd(DateInterval.Month, 12 / iFrecuency, dtLCD), 0, DT_StockDetail(0)("qCountryID"))
                     ' The new dates are written back into the lookup's first row, so later reads
                     ' of that row see them.
                     dtSwap(0)("LCD") = dtLCD
@@ -184,7 +184,7 @@ Partial Public Class UcRPDEVDealEntryScr
                 dCost = 0
                 ' Gross = face * (1 + (YTM - yield)/100 * days/holding days), with the sign from
                 ' iLS.
-                dGross = CurrencyRound(iLS * dUnitFaceValue * (1 + ((dMaturityYTM - dYield) / 100 * (DateDiff(DateInterval.Day, dtLCD, dtNCD, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) / iHoldingPeriodDays))), sCurrencyCode)
+                dGross = FendarenServices.UtilityService.CurrencyRound(iLS * dUnitFaceValue * (1 + ((dMaturityYTM - dYield) / 100 * (DateDiff(DateInterval.Day, dtLCD, dtNCD, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) / iHoldingPeriodDays))), sCurrencyCode)
                 dNet = dGross
 
         End Select

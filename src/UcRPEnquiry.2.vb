@@ -424,6 +424,22 @@ Partial Public Class UcRPEnquiry
     End Sub
 
 
+    ''' <summary>
+    ''' Runs when the pivot has retrieved its fields: as the grid does in
+    ''' BackgroundWorkerData_RunWorkerCompleted, a chosen template's saved layout is restored, and
+    ''' the row area is fitted.
+    ''' </summary>
+    Private Sub hz(ByVal result As Object)
+        If DsQuery.Tables.Count > 0 Then
+            If CmbSelectType.SelectedIndex = 0 Then
+                Dim str As Stream = New MemoryStream(DTTemplate(0).PivotGridLayout)
+                PivotGCResult.RestoreLayoutFromStream(str)
+                str.Seek(0, SeekOrigin.Begin)
+            End If
+            PivotGCResult.BestFitRowArea()
+        End If
+    End Sub
+
     Private Sub UcRPEnquiry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If boolPivotOrGrid Then

@@ -24,7 +24,7 @@ Partial Public Class UcRPEnquiry
         ' Adding grpParameter here moves it off the popup form and back onto this control. It is
         ' parked at (0, 200) behind the other controls until the popup needs it again.
         Controls.Add(grpParameter)
-        grpParameter.Location = New Drawing.Point(0, 200)
+        grpParameter.Location = New System.Drawing.Point(0, 200)
         grpParameter.SendToBack()
 
         ' Closing the popup raises FormClosed, which runs multiPForm_Closed and again places the
@@ -125,18 +125,18 @@ Partial Public Class UcRPEnquiry
         Select Case multiPStr
             Case "print"
                 Controls.Add(grpPrint)
-                grpPrint.Location = New Drawing.Point(0, 200)
+                grpPrint.Location = New System.Drawing.Point(0, 200)
                 grpPrint.SendToBack()
             Case "filter"
                 Controls.Add(grpQueryText)
                 ' The query text group comes back hidden. It is not shown again just because the
                 ' popup closed.
                 grpQueryText.Visible = False
-                grpQueryText.Location = New Drawing.Point(0, 200)
+                grpQueryText.Location = New System.Drawing.Point(0, 200)
                 grpQueryText.SendToBack()
             Case "sp"
                 Controls.Add(grpParameter)
-                grpParameter.Location = New Drawing.Point(0, 200)
+                grpParameter.Location = New System.Drawing.Point(0, 200)
                 grpParameter.SendToBack()
         End Select
     End Sub

@@ -8,12 +8,6 @@ Partial Public Class UcRPFXDealEntry
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     ''' <summary>
-    ''' Fills lpdwProcessId with the id of the process that owns the window.
-    ''' </summary>
-    Public Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hWnd As IntPtr, _
-ByRef lpdwProcessId As Integer) As Integer
-
-    ''' <summary>
     ''' The stock code must have at least three "*"-separated parts; parts 1 and 2 form the pair,
     ''' e.g. "X*USD*EUR" gives "USD/EUR". The result is "" unless exactly one matching pair is
     ''' found.

@@ -6,8 +6,6 @@ Imports FendarenServiceRef
 Partial Public Class UcRPFXDealEntry
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Public Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hWnd As IntPtr, ByRef lpdwProcessId As Integer) As Integer
-
     Private Function GetMaxRecord(Optional v_ObjSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing) As Integer
         Dim v_iRecord As Integer
         Try

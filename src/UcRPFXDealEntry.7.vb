@@ -41,9 +41,9 @@ Partial Public Class UcRPFXDealEntry
                 If cmbSettleType.SelectedIndex = 0 Then
                     dtpSpotDate.DateTime = CDate(dtpTradeDate.EditValue)
                 ElseIf cmbSettleType.SelectedIndex = 1 Then
-                    dtpSpotDate.DateTime = GetWorkDay(CDate(dtpTradeDate.EditValue), 1, GetDesc("qCountryID", "aaAAACompanySdf", "qCompanyID", g_CurrentCompanyID))
+                    dtpSpotDate.DateTime = FendarenServices.UtilityService.GetWorkDay(CDate(dtpTradeDate.EditValue), 1, FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAACompanySdf", "qCompanyID", g_CurrentCompanyID))
                 ElseIf cmbSettleType.SelectedIndex = 2 Then
-                    dtpSpotDate.DateTime = GetWorkDay(CDate(dtpTradeDate.EditValue), 2, GetDesc("qCountryID", "aaAAACompanySdf", "qCompanyID", g_CurrentCompanyID))
+                    dtpSpotDate.DateTime = FendarenServices.UtilityService.GetWorkDay(CDate(dtpTradeDate.EditValue), 2, FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAACompanySdf", "qCompanyID", g_CurrentCompanyID))
                 End If
             End If
         Catch ex As Exception
@@ -99,8 +99,8 @@ Partial Public Class UcRPFXDealEntry
 
         Dim DealerName As String = SecurityManager.CurrentUser.U_ID
         ' Shows N/A when no counterparty is selected instead of looking up an empty code.
-        Dim CounterParty As String = IIf(cmbFI.Text = "", "N/A", GetDesc("CPName", "aaAAACounterPartySdf", "qCPCode", cmbFI.Text))
-        Dim PCMName As String = GetDesc("RepresentativeName", "aaAAARepresentativeSdf", "qRepresentativeID", GridView1.GetRowCellValue(i, "qRepresentativeID"))
+        Dim CounterParty As String = IIf(cmbFI.Text = "", "N/A", FendarenServices.UtilityService.GetDesc("CPName", "aaAAACounterPartySdf", "qCPCode", cmbFI.Text))
+        Dim PCMName As String = FendarenServices.UtilityService.GetDesc("RepresentativeName", "aaAAARepresentativeSdf", "qRepresentativeID", GridView1.GetRowCellValue(i, "qRepresentativeID"))
 
         Dim Currency1 As String = ""
         Dim Currency2 As String = ""
@@ -207,7 +207,7 @@ Partial Public Class UcRPFXDealEntry
             ' A new FRG group number is drawn only when the screen has none, so reopening a group
             ' keeps its ID.
             If sGroupID = "" Then
-                sGroupID = GetFendarenRunNo("FRG")
+                sGroupID = FendarenServices.UtilityService.GetFendarenRunNo("FRG")
             End If
 
             ' The end-of-day check runs on every row before anything is written, so one failing
@@ -236,13 +236,13 @@ Partial Public Class UcRPFXDealEntry
                     ' The table is reloaded for each row, so each update call covers only that
                     ' row's order.
                     PlacementDT = New FoCurOrderTrnDataTable
-                    PlacementDT = GetFoCurOrdTrnByCurOrdID(.GetRowCellValue(i, "qCurTrnID"))
+                    PlacementDT = FendarenServices.RadarDerivativeService.GetFoCurOrdTrnByCurOrdID(.GetRowCellValue(i, "qCurTrnID"))
 
                     If PlacementDT.Rows.Count = 0 Then
                         ' A new row gets its own FRX number and zeroed order-stage amounts and
                         ' rates. An existing row keeps its order-stage values.
                         drBuySell = PlacementDT.NewFoCurOrderTrnRow()  'GET new row to Insert
-                        drBuySell.qCurTrnID = GetFendarenRunNo("FRX")
+                        drBuySell.qCurTrnID = FendarenServices.UtilityService.GetFendarenRunNo("FRX")
                         drBuySell.qGroupID = sGroupID
                         bIsNew = True
                         drBuySell.OrderBuyWSAmt = 0
@@ -372,10 +372,10 @@ Partial Public Class UcRPFXDealEntry
                     drBuySell.ValCode = ""
                     drBuySell.ReferenceNo = ""
                     drBuySell.DeliverFXFlag = 0
-                    drBuySell.DealerKeyInDate = g_dtSysNow()
+                    drBuySell.DealerKeyInDate = FendarenServices.UtilityService.g_dtSysNow()
                     drBuySell.DealerKeyInBy = SecurityManager.CurrentUser.U_ID
 
-                    drBuySell.KeyInDate = g_dtSysNow()
+                    drBuySell.KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
                     drBuySell.KeyInBy = SecurityManager.CurrentUser.U_ID
 
                     ' The linked instruction is set to DONE in its own update before this order
@@ -383,19 +383,19 @@ Partial Public Class UcRPFXDealEntry
                     If .GetRowCellValue(i, "qInstructionID") <> "" Then
                         Dim dtInstruct As FoAAAInstructionTrnDataTable = New FoAAAInstructionTrnDataTable
                         Dim drInstruct As FoAAAInstructionTrnRow = dtInstruct.NewFoAAAInstructionTrnRow
-                        dtInstruct = GetFoAAAInstructionTrnByID(.GetRowCellValue(i, "qInstructionID"))
+                        dtInstruct = FendarenServices.RadarPortFolioService.GetFoAAAInstructionTrnByID(.GetRowCellValue(i, "qInstructionID"))
                         dtInstruct(0).Status = "DONE"
-                        UpdateFoAAAInstructionTrn(dtInstruct)
+                        FendarenServices.RadarPortFolioService.UpdateFoAAAInstructionTrn(dtInstruct)
                     End If
 
                     'Email to PCM
-                    Dim PCMName As String = GetDesc("RepresentativeName", "aaAAARepresentativeSdf", "qRepresentativeID", .GetRowCellValue(i, "qRepresentativeID"))
+                    Dim PCMName As String = FendarenServices.UtilityService.GetDesc("RepresentativeName", "aaAAARepresentativeSdf", "qRepresentativeID", .GetRowCellValue(i, "qRepresentativeID"))
                     ' Mail goes only to representatives whose name resolves to something other
                     ' than empty or "0". It is sent before the row is saved.
                     If PCMName <> "" And PCMName <> "0" Then
                         Dim mySubject As String = PCMName & " - FX - Done"
 
-                        SendMail(GetDesc("Email", "aaAAARepresentativeSdf", "qRepresentativeID", .GetRowCellValue(i, "qRepresentativeID")),
+                        SendMail(FendarenServices.UtilityService.GetDesc("Email", "aaAAARepresentativeSdf", "qRepresentativeID", .GetRowCellValue(i, "qRepresentativeID")),
                                  mySubject,
                                  sHTMLEmailBody(drBuySell.qCurTrnID, drBuySell.Uploaded, i))
                         ' The row is marked as sent after SendMail returns, so the flag is stored
@@ -410,7 +410,7 @@ Partial Public Class UcRPFXDealEntry
                     End If
                     ' Each row is committed on its own, so an error partway leaves the earlier
                     ' rows saved.
-                    UpdateFoCurOrdTrn(PlacementDT)
+                    FendarenServices.RadarDerivativeService.UpdateFoCurOrdTrn(PlacementDT)
 
                 End With
             Next

@@ -66,8 +66,8 @@ Partial Public Class UcRPFXDealEntry
     ''' Each DXValidationProvider keeps its own rule set and checks only the controls registered
     ''' with it. Validating one provider does not touch the other's controls.
     ''' </summary>
-    Friend WithEvents dvpFXDeal As DXErrorProvider.DXValidationProvider
-    Friend WithEvents dvpFXDealWS As DXErrorProvider.DXValidationProvider
+    Friend WithEvents dvpFXDeal As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
+    Friend WithEvents dvpFXDealWS As DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider
     Friend WithEvents btnImport As SimpleButton
     Friend WithEvents grpUploadErrorList As GroupControl
     Friend WithEvents ListBoxExcelUpload As ListBoxControl
@@ -87,32 +87,17 @@ Partial Public Class UcRPFXDealEntry
     ''' </summary>
     Private dTotalAmt As Double
     Public DTGrid As DataTable
-    ''' <summary>
-    ''' Every name in this list is a String, and each one is Nothing until it is assigned.
-    ''' </summary>
-    Public strReady As String
-    Public strSelectFundtoProceed As String
-    Public strError As String
-    Private StrCmdTranCode1 As String
-    Private StrCmdTranCode2 As String
-    Private StrCmdTranCode3 As String
-
-    Private StrCmdTOD As String
-    Private StrCmdTOM As String
-    Private StrCmdSPOT As String
 
     Private sCol As String
     ''' <summary>
     ''' These arrays are Nothing until assigned. For Each or Length on them before that throws
     ''' NullReferenceException.
     ''' </summary>
-    Private bFO As Boolean
     Private objFO() As Object
     Private objBO() As Object
     Private objAll() As Object
     Private objNormal() As Object
     Private objWS() As Object, objImport() As Object
-    Private sTrnID As String
     Private objValidate() As Object, objValidateWS() As Object
     ''' <summary>
     ''' An Excel.Application reference is a COM proxy to a separate Excel process. That process

@@ -67,14 +67,6 @@ Partial Public Class UcRPFXOrder
     ''' </summary>
     Public DTGrid As DataTable
 
-    ''' <summary>
-    ''' These message strings are public and stay Nothing until assigned. Code that shows them must
-    ''' not assume they hold text.
-    ''' </summary>
-    Public strLoading As String, strReady As String, strSelectFundtoProceed As String,
-         strError As String, strValidationFail As String, strMsgSave As String,
-         strModeSave As String, strErrInExeCapModule As String, strMsgConfirmDelete As String,
-         strDeleteConfirmation As String
     Dim strScreenCleared As String, hdrDone As String
     Dim dTotalOrder As Double
 

@@ -122,7 +122,7 @@ Partial Public Class UcRPFundExpensesPayment
             ' but only if the box was ticked before.
             chkAllSelect.Checked = False
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -165,7 +165,7 @@ Partial Public Class UcRPFundExpensesPayment
             End If
 
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -206,7 +206,7 @@ Partial Public Class UcRPFundExpensesPayment
                 e.Appearance.BackColor = Color.White
             End If
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -227,7 +227,7 @@ Partial Public Class UcRPFundExpensesPayment
                 ValidateMainControl = False
             End If
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentaionPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentaionPolicy") Then
                 Throw
             End If
         End Try
@@ -349,7 +349,7 @@ Partial Public Class UcRPFundExpensesPayment
             End If
 
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -362,14 +362,14 @@ Partial Public Class UcRPFundExpensesPayment
         Next
     End Sub
 
-    Private Sub RgrpSubStatus_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub RgrpSubStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RgrpSubStatus.SelectedIndexChanged
         Try
             SetControlbyStatus(RgrpSubStatus.SelectedIndex)
             ' A change of status filter drops any earlier selection, so no row ticked under
             ' another filter is cancelled by mistake.
             chkAllSelect.Checked = False
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -380,7 +380,7 @@ Partial Public Class UcRPFundExpensesPayment
         Try
 
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -414,7 +414,7 @@ Partial Public Class UcRPFundExpensesPayment
                 Next
             End If
         Catch ex As Exception
-            If UI.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try

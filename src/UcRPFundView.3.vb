@@ -41,8 +41,8 @@ Partial Public Class UcRPFundView
                 ' shares rather than an error.
                 dbPortFolioValue = FendarenServices.RadarStockService.GetTotalNAVByFundGrpDate(Me.dtBoBizDate, Me.CmbFundGrpCode.EditValue.ToString)
 
-                Dim DTKLSESector As New dsSDFCommon.aaAAASectorKLSESdfDataTable
-                Dim DTInternalSector As New dsSDFCommon.aaAAASectorInternalSdfDataTable
+                Dim DTKLSESector As New RS_SDFCommon.dsSDFCommon.aaAAASectorKLSESdfDataTable
+                Dim DTInternalSector As New RS_SDFCommon.dsSDFCommon.aaAAASectorInternalSdfDataTable
                 ' The stock grid stays empty until a product branch below binds its table, so a
                 ' product type outside BND, DEV, CSH and EQT leaves it empty.
                 GridStock.DataSource = Nothing

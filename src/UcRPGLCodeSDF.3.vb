@@ -372,6 +372,9 @@ Partial Public Class UcRPGLCodeSdf
             If MessageBox.Show(MYLanguage.Str_AreYouSureSave, MYLanguage.Str_SaveConfirmation, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                 Exit Sub
             Else
+                For Each v_obj As Control In v_arObj
+                    CreateNewGL(v_obj)
+                Next
                 txtAccType.Text = ""
                 txtDescription.Text = ""
                 txtProdCode.Text = ""
@@ -382,6 +385,208 @@ Partial Public Class UcRPGLCodeSdf
 
 
     Private Sub TxtProdCode_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtProdCode.Validating
+    End Sub
+
+    ''' <summary>
+    ''' Each code built from a map library prefix is checked against that prefix, the same way as
+    ''' txtBSUnFXGnL and txtTaxable. A code that does not match is marked OrangeRed, which
+    ''' CheckBGColor then counts.
+    ''' </summary>
+    Private Sub TxtGLCode_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        txtCost.EditValueChanged, txtGains.EditValueChanged, txtAmort.EditValueChanged, txtAccretion.EditValueChanged, txtIncome.EditValueChanged, txtFXGain.EditValueChanged, _
+        txtTaxExempt.EditValueChanged, txtFee.EditValueChanged, txtTaxRecover.EditValueChanged, txtBSAmort.EditValueChanged, txtBSAccre.EditValueChanged, txtBSUnGnL.EditValueChanged, _
+        txtPLAmort.EditValueChanged, txtPLAccre.EditValueChanged, txtPLInVal.EditValueChanged, txtPLUnGnL.EditValueChanged, txtPLUnFXGnL.EditValueChanged, _
+        txtCTAmort.EditValueChanged, txtCTAccre.EditValueChanged, txtCTInVal.EditValueChanged, txtCTUnGnL.EditValueChanged, txtCTUnFXGnL.EditValueChanged
+        Dim v_cTextBox As TextEdit = CType(sender, TextEdit)
+        Dim v_sPrefix As String = ""
+        ' The prefixes are the ones ValidateProdCode builds each code from.
+        Select Case v_cTextBox.Name
+            Case "txtCost" : v_sPrefix = "BS Cost"
+            Case "txtGains" : v_sPrefix = "PL Gains"
+            Case "txtAmort" : v_sPrefix = "PL Amort"
+            Case "txtAccretion" : v_sPrefix = "PL Accre"
+            Case "txtIncome" : v_sPrefix = "PL Income"
+            Case "txtFXGain" : v_sPrefix = "PL FxGnL"
+            Case "txtTaxExempt" : v_sPrefix = "Div TaxExempt"
+            Case "txtFee" : v_sPrefix = "Div Exp"
+            Case "txtTaxRecover" : v_sPrefix = "Div TaxRec"
+            Case "txtBSAmort" : v_sPrefix = "BS ValAmort"
+            Case "txtBSAccre" : v_sPrefix = "BS ValAccr"
+            Case "txtBSUnGnL" : v_sPrefix = "BS ValGain"
+            Case "txtPLAmort" : v_sPrefix = "PL ValAmort"
+            Case "txtPLAccre" : v_sPrefix = "PL ValAccr"
+            Case "txtPLInVal" : v_sPrefix = "PL ValIncome"
+            Case "txtPLUnGnL" : v_sPrefix = "PL ValGain"
+            Case "txtPLUnFXGnL" : v_sPrefix = "PL ValFXGnL"
+            Case "txtCTAmort" : v_sPrefix = "CTRL ValAmort"
+            Case "txtCTAccre" : v_sPrefix = "CTRL ValAccr"
+            Case "txtCTInVal" : v_sPrefix = "CTRL ValIncome"
+            Case "txtCTUnGnL" : v_sPrefix = "CTRL ValGain"
+            Case "txtCTUnFXGnL" : v_sPrefix = "CTRL ValFXGnL"
+        End Select
+        If v_cTextBox.Text <> "" Then
+            If CheckFormatBreach(v_sPrefix, v_cTextBox) = False Then
+                v_cTextBox.Properties.Appearance.BackColor = Color.OrangeRed
+            Else
+                v_cTextBox.Properties.Appearance.BackColor = Color.FromArgb(&HFF, &HF7, &HF5, &HF1)
+            End If
+        Else
+            v_cTextBox.Properties.Appearance.BackColor = Color.FromArgb(&HFF, &HF7, &HF5, &HF1)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The four codes that also have a pick list must be one of the GL chart codes that list
+    ''' offers (the map codes LoadCMB uses for the matching combo).
+    ''' </summary>
+    Private Sub TxtGLList_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPreAcq.EditValueChanged, txtIncDebt.EditValueChanged, txtTrDebt.EditValueChanged, txtTrCred.EditValueChanged
+        Dim v_cTextBox As TextEdit = CType(sender, TextEdit)
+        Dim v_arMapCode() As String = {}
+        Dim v_bFound As Boolean = False
+        Select Case v_cTextBox.Name
+            Case "txtPreAcq" : v_arMapCode = {"130", "799"}
+            Case "txtIncDebt" : v_arMapCode = {"139", "299"}
+            Case "txtTrDebt" : v_arMapCode = {"200"}
+            Case "txtTrCred" : v_arMapCode = {"300"}
+        End Select
+        If v_cTextBox.Text <> "" Then
+            For Each v_sMapCode As String In v_arMapCode
+                For Each v_dr As DataRow In FendarenServices.SDFAccoutingService.GetGLChartByGLMapCode(v_sMapCode).Rows
+                    If v_dr("qGLCode").ToString = v_cTextBox.Text Then v_bFound = True
+                Next
+            Next
+        End If
+        If v_cTextBox.Text <> "" And v_bFound = False Then
+            v_cTextBox.Properties.Appearance.BackColor = Color.OrangeRed
+        Else
+            v_cTextBox.Properties.Appearance.BackColor = Color.FromArgb(&HFF, &HF7, &HF5, &HF1)
+        End If
+    End Sub
+
+    Private Sub TxtProdCode_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProdCode.EditValueChanged
+        ' Every code is rebuilt from the product code as it is typed; an emptied code leaves the
+        ' others as they are.
+        If txtProdCode.Text <> "" Then
+            ValidateProdCode(txtProdCode.Text)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Picking an existing account type shows its investment type and description and allows Edit.
+    ''' </summary>
+    Private Sub CMBAccType_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBAccType.EditValueChanged
+        Try
+            If CMBAccType.ItemIndex > -1 Then
+                Dim DT As DataTable = CMBAccType.Properties.DataSource
+                txtAccType.EditValue = DT.Rows(CMBAccType.ItemIndex)("qAccType")
+                txtInvType.EditValue = DT.Rows(CMBAccType.ItemIndex)("qInvType")
+                txtDescription.EditValue = DT.Rows(CMBAccType.ItemIndex)("Description")
+                btnSave.Enabled = True
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A new account type must not be one that already exists.
+    ''' </summary>
+    Private Sub TxtAccType_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtAccType.Validating
+        Try
+            If sMode = "Add" And txtAccType.Text <> "" Then
+                If CStr(FendarenServices.UtilityService.GetDesc("qAccType", "BoAAAGLCodeSdf", "qAccType", txtAccType.Text, "")) <> "" Then
+                    MessageBox.Show(txtAccType.Text & MYLanguage.Str_AlreadyExist, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    e.Cancel = True
+                End If
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens the account details and every code group for typing. Add also opens the new account
+    ''' type; Edit keeps the one picked.
+    ''' </summary>
+    Private Sub EditPage()
+        CMBAccType.Enabled = False
+        txtAccType.Enabled = (sMode = "Add")
+        txtDescription.Enabled = True
+        txtProdCode.Enabled = True
+        txtInvType.Enabled = True
+        For Each v_cGroup As Control In New Control() {gcTransaction, gcDividend, gcValuation, gcFreeForm, gcReserve}
+            EnableReadOnly(v_cGroup)
+        Next
+        btnSave.Enabled = True
+        btnSave.Text = MYLanguage.Btn_Save
+        btnSave.Appearance.Image = My.Resources.Fendaren_Save
+    End Sub
+
+    Private Sub BtnNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNew.Click
+        Try
+            sMode = "Add"
+            txtAccType.Text = ""
+            txtDescription.Text = ""
+            txtProdCode.Text = ""
+            txtInvType.Text = ""
+            Init()
+            EditPage()
+            txtAccType.Focus()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The button reads Edit until pressed once, then Save. Save is refused while any code is
+    ''' marked as wrong.
+    ''' </summary>
+    Private Sub BtnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            If btnSave.Text = MYLanguage.Btn_EditS Then
+                sMode = "Edit"
+                EditPage()
+            ElseIf CheckBGColor({gcTransaction, gcDividend, gcValuation, gcFreeForm, gcReserve}) Then
+                MessageBox.Show(MYLanguage.Str_InvalidGLCodeEntered, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Else
+                SaveRecord()
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub BtnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Try
+            sMode = ""
+            txtAccType.Text = ""
+            txtDescription.Text = ""
+            txtProdCode.Text = ""
+            txtInvType.Text = ""
+            txtAccType.Enabled = False
+            txtDescription.Enabled = False
+            txtProdCode.Enabled = False
+            txtInvType.Enabled = False
+            ' The code boxes go back to read-only, as they start.
+            For Each v_cGroup As Control In New Control() {gcTransaction, gcDividend, gcValuation, gcFreeForm, gcReserve}
+                For Each c As Control In v_cGroup.Controls
+                    If c.[GetType]() Is GetType(DevExpress.XtraEditors.TextEdit) Then CType(c, TextEdit).Properties.[ReadOnly] = True
+                Next
+            Next
+            Init()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
     End Sub
 
 End Class

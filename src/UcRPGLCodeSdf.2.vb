@@ -263,5 +263,20 @@ Partial Public Class UcRPGLCodeSdf
             End If
         End Try
     End Sub
+    ''' <summary>
+    ''' The two plain combo boxes (taxable, B/S unrealized FX) have no lookup in LoadCMB: the drop-down
+    ''' button only opens the list they hold.
+    ''' </summary>
+    Private Sub ComboControl_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+        Try
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
+                sender.ShowPopup()
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
 #End Region
 End Class

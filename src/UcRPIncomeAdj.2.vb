@@ -40,7 +40,7 @@ Partial Public Class UcRPIncomeAdj
     ''' Field initializers run before the constructor body, so this setting is read once per control
     ''' instance; a change made later is not seen until the screen is created again.
     ''' </summary>
-    Dim sEQTHandlingFeeFlag As String = GetCompanySetting("EQTHandlingFee")
+    Dim sEQTHandlingFeeFlag As String = FendarenServices.UtilityService.GetCompanySetting("EQTHandlingFee")
     Dim bHoldingChange As Boolean = False
 
     Public Sub New()

@@ -116,23 +116,23 @@ Partial Public Class UcRPIncomeAdj
                     ' The text is converted to Double implicitly. Blank or non-numeric input
                     ' throws and ends in the Catch. Math.Round rounds halves to even, so 0.125
                     ' becomes 0.12.
-                    l_dSCGrossProceed = Math.Round(txtSCGrossProceed.Text, 2)
-                    l_dSCNetProceed = Math.Round(txtSCNetProceed.Text, 2)
-                    l_dSCTaxGrossProceed = Math.Round(txtSCTaxGrossProceed.Text, 2)
-                    l_dSCTaxExempGrossProceed = Math.Round(txtSCTaxExempGrossProceed.Text, 2)
-                    l_dSCOtherCharges = Math.Round(txtSCOtherCharges.Text, 2)
-                    l_dSCTaxAmount = Math.Round(txtSCTaxAmount.Text, 2)
-                    l_dSCIncPur = Math.Round(txtSCIncPur.Text, 2)
+                    l_dSCGrossProceed = Math.Round(CDec(txtSCGrossProceed.Text), 2)
+                    l_dSCNetProceed = Math.Round(CDec(txtSCNetProceed.Text), 2)
+                    l_dSCTaxGrossProceed = Math.Round(CDec(txtSCTaxGrossProceed.Text), 2)
+                    l_dSCTaxExempGrossProceed = Math.Round(CDec(txtSCTaxExempGrossProceed.Text), 2)
+                    l_dSCOtherCharges = Math.Round(CDec(txtSCOtherCharges.Text), 2)
+                    l_dSCTaxAmount = Math.Round(CDec(txtSCTaxAmount.Text), 2)
+                    l_dSCIncPur = Math.Round(CDec(txtSCIncPur.Text), 2)
                     ' At an exchange rate of exactly 1 the foreign-currency net proceed is
                     ' sent as 0. The other foreign-currency fields are still sent as entered.
-                    l_dFCNetProceed = IIf(txtExchangeRate.Text = 1, 0, Math.Round(txtFCNetProceed.Text, 2))
-                    l_dFCTaxGrossProceed = Math.Round(txtFCTaxGrossProceed.Text, 2)
-                    l_dFCTaxExempGrossProceed = Math.Round(txtFCTaxExempGrossProceed.Text, 2)
-                    l_dFCOtherCharges = Math.Round(txtFCOtherCharges.Text, 2)
-                    l_dFCTaxAmount = Math.Round(txtFCTaxAmount.Text, 2)
-                    l_dFCIncPur = Math.Round(txtFCIncPur.Text, 2)
+                    l_dFCNetProceed = IIf(txtExchangeRate.Text = 1, 0, Math.Round(CDec(txtFCNetProceed.Text), 2))
+                    l_dFCTaxGrossProceed = Math.Round(CDec(txtFCTaxGrossProceed.Text), 2)
+                    l_dFCTaxExempGrossProceed = Math.Round(CDec(txtFCTaxExempGrossProceed.Text), 2)
+                    l_dFCOtherCharges = Math.Round(CDec(txtFCOtherCharges.Text), 2)
+                    l_dFCTaxAmount = Math.Round(CDec(txtFCTaxAmount.Text), 2)
+                    l_dFCIncPur = Math.Round(CDec(txtFCIncPur.Text), 2)
                     ' Fair value keeps four decimals here, while the money fields keep two.
-                    l_dCummFV = Math.Round(txtCummFV.Text, 4)
+                    l_dCummFV = Math.Round(CDec(txtCummFV.Text), 4)
                     l_dTBuyCapital = Math.Round(!TranBuyCapital, 2)
 
                     ' Guards the division by c_Holding below.
@@ -179,7 +179,7 @@ Partial Public Class UcRPIncomeAdj
 
             ' The sign of the entered gross is ignored. An original of 1000 with 400 entered
             ' gives 0.4.
-            Dim l_dSplitPercen As Double = Math.Abs(txtSCGrossProceed.Text) / c_SCGrossProceed
+            Dim l_dSplitPercen As Double = Math.Abs(CDec(txtSCGrossProceed.Text)) / c_SCGrossProceed
             Dim l_dSCGrossProceed As Double, l_dSCNetProceed As Double, l_dSCTaxGrossProceed As Double, l_dSCTaxExempGrossProceed As Double
             Dim l_dSCOtherCharges As Double, l_dSCTaxAmount As Double, l_dSCIncPur As Double, l_dFCNetProceed As Double
             Dim l_dFCTaxGrossProceed As Double, l_dFCTaxExempGrossProceed As Double, l_dFCOtherCharges As Double, l_dFCTaxAmount As Double
@@ -199,20 +199,20 @@ Partial Public Class UcRPIncomeAdj
                         l_dtCycleDate = dtpAccDate.DateTime.Date
                     End If
 
-                    l_dSCGrossProceed = Math.Round(txtSCGrossProceed.Text, 2)
-                    l_dSCNetProceed = Math.Round(txtSCNetProceed.Text, 2)
-                    l_dSCTaxGrossProceed = Math.Round(txtSCTaxGrossProceed.Text, 2)
-                    l_dSCTaxExempGrossProceed = Math.Round(txtSCTaxExempGrossProceed.Text, 2)
-                    l_dSCOtherCharges = Math.Round(txtSCOtherCharges.Text, 2)
-                    l_dSCTaxAmount = Math.Round(txtSCTaxAmount.Text, 2)
-                    l_dSCIncPur = Math.Round(txtSCIncPur.Text, 2)
-                    l_dFCNetProceed = IIf((txtExchangeRate.Text = 1), 0, Math.Round(txtFCNetProceed.Text, 2))
-                    l_dFCTaxGrossProceed = Math.Round(txtFCTaxGrossProceed.Text, 2)
-                    l_dFCTaxExempGrossProceed = Math.Round(txtFCTaxExempGrossProceed.Text, 2)
-                    l_dFCOtherCharges = Math.Round(txtFCOtherCharges.Text, 2)
-                    l_dFCTaxAmount = Math.Round(txtFCTaxAmount.Text, 2)
-                    l_dFCIncPur = Math.Round(txtFCIncPur.Text, 2)
-                    l_dCummFV = Math.Round(txtCummFV.Text, 2)
+                    l_dSCGrossProceed = Math.Round(CDec(txtSCGrossProceed.Text), 2)
+                    l_dSCNetProceed = Math.Round(CDec(txtSCNetProceed.Text), 2)
+                    l_dSCTaxGrossProceed = Math.Round(CDec(txtSCTaxGrossProceed.Text), 2)
+                    l_dSCTaxExempGrossProceed = Math.Round(CDec(txtSCTaxExempGrossProceed.Text), 2)
+                    l_dSCOtherCharges = Math.Round(CDec(txtSCOtherCharges.Text), 2)
+                    l_dSCTaxAmount = Math.Round(CDec(txtSCTaxAmount.Text), 2)
+                    l_dSCIncPur = Math.Round(CDec(txtSCIncPur.Text), 2)
+                    l_dFCNetProceed = IIf((txtExchangeRate.Text = 1), 0, Math.Round(CDec(txtFCNetProceed.Text), 2))
+                    l_dFCTaxGrossProceed = Math.Round(CDec(txtFCTaxGrossProceed.Text), 2)
+                    l_dFCTaxExempGrossProceed = Math.Round(CDec(txtFCTaxExempGrossProceed.Text), 2)
+                    l_dFCOtherCharges = Math.Round(CDec(txtFCOtherCharges.Text), 2)
+                    l_dFCTaxAmount = Math.Round(CDec(txtFCTaxAmount.Text), 2)
+                    l_dFCIncPur = Math.Round(CDec(txtFCIncPur.Text), 2)
+                    l_dCummFV = Math.Round(CDec(txtCummFV.Text), 2)
                     l_dTBuyCapital = Math.Round(!TranBuyCapital, 2)
                     ' Cost follows the split ratio. CummCost 5000 at 0.4 gives 2000.00.
                     l_dBCummCost = Math.Round((l_BoTransaction(0).CummCost * l_dSplitPercen), 2)

@@ -31,12 +31,12 @@ Partial Public Class UcRPIncomeAdj
         txtSCTaxAmount.Text = Math.Round(c_SCTaxAmount * ratio, 2)
         ' At a rate of 1 the foreign amounts copy the local ones, so both sides match exactly.
         If txtExchangeRate.Text = 1 Then
-            txtFCGrossProceed.Text = Math.Round(txtSCGrossProceed.Text, 2)
-            txtFCNetProceed.Text = Math.Round(txtSCNetProceed.Text, 2)
-            txtFCTaxGrossProceed.Text = Math.Round(txtSCTaxGrossProceed.Text, 2)
-            txtFCTaxExempGrossProceed.Text = Math.Round(txtSCTaxExempGrossProceed.Text, 2)
-            txtFCOtherCharges.Text = Math.Round(txtSCOtherCharges.Text, 2)
-            txtFCTaxAmount.Text = Math.Round(txtSCTaxAmount.Text, 2)
+            txtFCGrossProceed.Text = Math.Round(CDec(txtSCGrossProceed.Text), 2)
+            txtFCNetProceed.Text = Math.Round(CDec(txtSCNetProceed.Text), 2)
+            txtFCTaxGrossProceed.Text = Math.Round(CDec(txtSCTaxGrossProceed.Text), 2)
+            txtFCTaxExempGrossProceed.Text = Math.Round(CDec(txtSCTaxExempGrossProceed.Text), 2)
+            txtFCOtherCharges.Text = Math.Round(CDec(txtSCOtherCharges.Text), 2)
+            txtFCTaxAmount.Text = Math.Round(CDec(txtSCTaxAmount.Text), 2)
         Else
             txtFCGrossProceed.Text = Math.Round(c_FCGrossProceed * ratio, 2)
             txtFCNetProceed.Text = Math.Round(c_FCNetProceed * ratio, 2)
@@ -65,23 +65,23 @@ Partial Public Class UcRPIncomeAdj
                 If chkAutoAdjust.Checked = True Then
                     ' Ratio is the edited value over the original, with the sign dropped. An
                     ' original of 200 and an entry of -50 give 0.25.
-                    ratio = Math.Abs(txtSCTaxGrossProceed.Text) / c_SCTaxGrossProceed
+                    ratio = Math.Abs(CDec(txtSCTaxGrossProceed.Text)) / c_SCTaxGrossProceed
                 End If
             Case 1
                 If chkAutoAdjust.Checked = True Then
-                    ratio = Math.Abs(txtSCTaxExempGrossProceed.Text) / c_SCTaxExeGrossProceed
+                    ratio = Math.Abs(CDec(txtSCTaxExempGrossProceed.Text)) / c_SCTaxExeGrossProceed
                 End If
             Case 2
                 If chkAutoAdjust.Checked = True Then
-                    ratio = Math.Abs(txtSCOtherCharges.Text) / c_SCOtherCharges
+                    ratio = Math.Abs(CDec(txtSCOtherCharges.Text)) / c_SCOtherCharges
                 End If
             Case 3
                 If chkAutoAdjust.Checked = True Then
-                    ratio = Math.Abs(txtSCTaxAmount.Text) / c_SCTaxAmount
+                    ratio = Math.Abs(CDec(txtSCTaxAmount.Text)) / c_SCTaxAmount
                 End If
             Case 4
                 If chkAutoAdjust.Checked = True Then
-                    ratio = Math.Abs(txtSCGrossProceed.Text) / c_SCGrossProceed
+                    ratio = Math.Abs(CDec(txtSCGrossProceed.Text)) / c_SCGrossProceed
                 Else
                     ' Without auto-adjust only FC gross follows, as SC gross divided by the
                     ' exchange rate.
@@ -89,7 +89,7 @@ Partial Public Class UcRPIncomeAdj
                 End If
             Case 5
                 If chkAutoAdjust.Checked = True Then
-                    ratio = Math.Abs(txtSCNetProceed.Text) / c_SCNetProceed
+                    ratio = Math.Abs(CDec(txtSCNetProceed.Text)) / c_SCNetProceed
                 Else
                     ' The control amount becomes the negated SC net so the balancing formulas
                     ' include it.
@@ -98,7 +98,7 @@ Partial Public Class UcRPIncomeAdj
                 End If
             Case 7
                 If chkAutoAdjust.Checked = True Then
-                    ratio = Math.Abs(txtCummFV.Text) / c_Holding
+                    ratio = Math.Abs(CDec(txtCummFV.Text)) / c_Holding
                 End If
         End Select
         ' With auto-adjust every field is rescaled; otherwise only the difference is recomputed.

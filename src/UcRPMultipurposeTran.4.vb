@@ -140,9 +140,9 @@ Partial Public Class UcRPMultipurposeTran
         Try
             ' Nothing is recomputed while bCalc is False.
             If bCalc Then
-                txtSCNetProceed.Text = -Math.Round(txtCost.Text, 2, MidpointRounding.AwayFromZero) - Math.Round(txtExpenses.Text, 2, MidpointRounding.AwayFromZero) +
-                                        Math.Round(txtAmortAccre.Text, 2, MidpointRounding.AwayFromZero) - Math.Round(txtPreAcq.Text, 2, MidpointRounding.AwayFromZero) +
-                                        Math.Round(txtIncome.Text, 2, MidpointRounding.AwayFromZero) + Math.Round(txtGains.Text, 2, MidpointRounding.AwayFromZero)
+                txtSCNetProceed.Text = -Math.Round(CDec(txtCost.Text), 2, MidpointRounding.AwayFromZero) - Math.Round(CDec(txtExpenses.Text), 2, MidpointRounding.AwayFromZero) +
+                                        Math.Round(CDec(txtAmortAccre.Text), 2, MidpointRounding.AwayFromZero) - Math.Round(CDec(txtPreAcq.Text), 2, MidpointRounding.AwayFromZero) +
+                                        Math.Round(CDec(txtIncome.Text), 2, MidpointRounding.AwayFromZero) + Math.Round(CDec(txtGains.Text), 2, MidpointRounding.AwayFromZero)
 
                 ReCalc()
             End If

@@ -389,7 +389,7 @@ Partial Public Class UcRPRollTransaction
                         ShowWaitForm()
                         Roll(v_iRollIndex, sMsg, False)
                     ElseIf cmbFundCode.EditValue = "ALL" Then
-                        XtraMessageBox.Show(MYLanguage.Str_CntRollALLFund + vbNewLine + MYLanguage.Str_PlsSelectSpecFund, MYLanguage.Str_InvalidSelection, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        DevExpress.XtraEditors.XtraMessageBox.Show(MYLanguage.Str_CntRollALLFund + vbNewLine + MYLanguage.Str_PlsSelectSpecFund, MYLanguage.Str_InvalidSelection, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
 
                 Case 23
@@ -397,7 +397,7 @@ Partial Public Class UcRPRollTransaction
                         ShowWaitForm()
                         Roll(v_iRollIndex, sMsg, False)
                     ElseIf cmbStockCode.EditValue = "ALL" Then
-                        XtraMessageBox.Show(MYLanguage.Str_ChangeAssetAccTypeAllStock + " " + MYLanguage.Str_PlsSelectSpecStock, MYLanguage.Str_InvalidSelection, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        DevExpress.XtraEditors.XtraMessageBox.Show(MYLanguage.Str_ChangeAssetAccTypeAllStock + " " + MYLanguage.Str_PlsSelectSpecStock, MYLanguage.Str_InvalidSelection, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
 
                 Case 24

@@ -72,7 +72,7 @@ Public Class UcRPShariahReclassUpload
     End Sub
 
     Private Sub LoadCmbCtrl(ByVal v_ObjCtrl As DevExpress.XtraEditors.LookUpEdit, Optional ByVal v_skey As String = Nothing)
-        Dim ctrlP As LookUpEditProperties = v_ObjCtrl.Properties
+        Dim ctrlP As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit = v_ObjCtrl.Properties
         Dim dt As New FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
         Try
             ' Loading is chosen by the control's Name, so renaming cmbSCIndex leaves the list
@@ -102,7 +102,7 @@ Public Class UcRPShariahReclassUpload
             ' Initialize and ReInitialize set EditValue to "", so an empty string is the
             ' unselected state this check rejects.
             If cmbSCIndex.EditValue = "" Then
-                XtraMessageBox.Show("Please select the SC or Index before clicking the Upload button", MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DevExpress.XtraEditors.XtraMessageBox.Show("Please select the SC or Index before clicking the Upload button", MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 
@@ -115,10 +115,10 @@ Public Class UcRPShariahReclassUpload
             ' shown.
             If FendarenServices.SDFSODEODService.ImportShariahReclassTrn(cmbSCIndex.EditValue, chkUpdAAASec.Checked, msgDesc, msgCode) Then
                 ShowWaitForm(False)
-                XtraMessageBox.Show(MYLanguage.Str_UploadShariahFileDone, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                DevExpress.XtraEditors.XtraMessageBox.Show(MYLanguage.Str_UploadShariahFileDone, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 ShowWaitForm(False)
-                XtraMessageBox.Show(MYLanguage.Str_UploadShariahFileFailed, MYLanguage.Hdr_Failed, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DevExpress.XtraEditors.XtraMessageBox.Show(MYLanguage.Str_UploadShariahFileFailed, MYLanguage.Hdr_Failed, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
             ' This clears the selection and checkbox after success or failure, but not when the

@@ -1,4 +1,4 @@
-Imports ObreRo.FendarenServiceRef
+Imports FendarenServiceRef
 Imports System.ServiceModel
 Imports FendarenControls.DevFendarenGrid
 Imports DevExpress.XtraGrid.Columns
@@ -59,5 +59,25 @@ Partial Public Class UcRPTranProcess
             End If
         End Try
     End Function
+
+    ''' <summary>
+    ''' Counts the trades in an external manager's upload file: its first three sheets hold the bond,
+    ''' cash and equity trades, counted from v_iStartRow as GetMaxRecord counts them. The counts come
+    ''' back through the ByRef arguments; a file that cannot be opened is marked "Error".
+    ''' </summary>
+    Private Sub LoadDataFromExcel(ByVal v_sManagerCode As String, ByVal v_sFilePath As String, ByRef r_iBondTotal As Object, ByRef r_iCashTotal As Object, ByRef r_iEquityTotal As Object, ByRef r_sFileExist As Object, ByVal v_iStartRow As Integer)
+        Dim xlBk As Microsoft.Office.Interop.Excel.Workbook = GetExcelBook("OPEN", v_sFilePath)
+        If xlBk Is Nothing Then
+            r_sFileExist = "Error"
+            Exit Sub
+        End If
+        Try
+            If xlBk.Worksheets.Count >= 1 Then r_iBondTotal = GetMaxRecord("EXTERNAL", "BND", xlBk.Worksheets(1), v_iStartRow)
+            If xlBk.Worksheets.Count >= 2 Then r_iCashTotal = GetMaxRecord("EXTERNAL", "CSH", xlBk.Worksheets(2), v_iStartRow)
+            If xlBk.Worksheets.Count >= 3 Then r_iEquityTotal = GetMaxRecord("EXTERNAL", "EQT", xlBk.Worksheets(3), v_iStartRow)
+        Finally
+            GetExcelBook("CLOSE", , xlBk)
+        End Try
+    End Sub
 
 End Class

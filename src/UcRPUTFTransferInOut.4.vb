@@ -14,7 +14,7 @@ Imports FendarenServiceRef.RS_RadarUTF
 Partial Public Class UcRPUTFTransferInOut
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Private Sub cmbStockCode_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub cmbStockCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbStockCode.EditValueChanged
         Try
             ' A stock code change runs the same exchange-rate refresh as a fund code change.
             exchangeRate(sender, e)
@@ -340,7 +340,7 @@ Partial Public Class UcRPUTFTransferInOut
 
     End Sub
 
-    Private Sub cmbFundCode_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub cmbFundCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbFundCode.EditValueChanged
         Try
             exchangeRate(sender, e)
         Catch ex As Exception

@@ -209,7 +209,7 @@ Partial Public Class UcRPUniversalProductTran
                 ' Halves round away from zero, so 0.125 becomes 0.13 and not 0.12.
                 txtCost.Text = Math.Round(txtUnit.Text * txtPrice.Text, 2, MidpointRounding.AwayFromZero)
                 ' With iSign 1, a cost of 1000 and expenses of 10 give a proceed of -1010.
-                txtProceed.Text = (iSign * -1) * Math.Round(txtCost.Text + txtExpenses.Text, 2, MidpointRounding.AwayFromZero)
+                txtProceed.Text = (iSign * -1) * Math.Round(CDec(txtCost.Text) + CDec(txtExpenses.Text), 2, MidpointRounding.AwayFromZero)
                 Recalc()
             End If
             ' The trade mode follows the units even when calculation is off.

@@ -153,7 +153,7 @@ Public Class UcRProExpPayment
                 oFrm = New FormRProExpPayment
                 ' Edit passes the selected ID as the index where New passes an empty one; the
                 ' value is the property code text.
-                oFrm.Code(sCode) = CmbStockCode.Text
+                oFrm.set_Code(sCode, CmbStockCode.Text)
                 oFrm.ShowDialog()
                 ' Reloads after the dialog closes, whatever its result.
                 LoadGrid()
@@ -177,7 +177,7 @@ Public Class UcRProExpPayment
             ' Edit and Delete skip this check and rely on a focused row instead.
             If dvpPropertyCode.Validate Then
                 Dim oFrm As New FormRProExpPayment
-                oFrm.Code("") = CmbStockCode.Text
+                oFrm.set_Code("", CmbStockCode.Text)
                 oFrm.ShowDialog()
                 LoadGrid()
             End If

@@ -56,73 +56,73 @@ Partial Public Class UcRSAllocation
 
                 ' For SP the gross proceeds are stored as negative.
                 If DT.Rows(i_Row)("qTrnCode") = "SP" Then
-                    DT.Rows(i_Row)("GrossProceed") = CurrencyRound(CDbl(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice"))), DT.Rows(i_Row)("SettCurrency")) * -1
+                    DT.Rows(i_Row)("GrossProceed") = FendarenServices.UtilityService.CurrencyRound(CDbl(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice"))), DT.Rows(i_Row)("SettCurrency")) * -1
                 Else
-                    DT.Rows(i_Row)("GrossProceed") = CurrencyRound(CDbl(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice"))), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("GrossProceed") = FendarenServices.UtilityService.CurrencyRound(CDbl(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice"))), DT.Rows(i_Row)("SettCurrency"))
                 End If
 
                 ' Brokerage fee below adds WSProfit, so on this path it always adds 0.
                 DT.Rows(i_Row)("WSProfit") = 0
 
                 If v_bDisableAutoCalculateFee = False Then
-                    DT.Rows(i_Row)("ClearingFee") = GetCalClearingFee(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("StampDuty") = GetCalStampDutyFee(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("ERate"), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("BrokerageFee") = GetCalBrokerageFee(v_sGroupType, DT.Rows(i_Row)("qFundCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, DT.Rows(i_Row)("qCPCode").ToString, v_sMarriedDealOmni, CDbl(v_dSpecialRate), CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("Quantity"), DT.Rows(i_Row)("SettCurrency")) + CDec(DT.Rows(i_Row)("WSProfit"))
+                    DT.Rows(i_Row)("ClearingFee") = FendarenServices.RadarStockService.GetCalClearingFee(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("StampDuty") = FendarenServices.RadarStockService.GetCalStampDutyFee(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("ERate"), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("BrokerageFee") = FendarenServices.RadarStockService.GetCalBrokerageFee(v_sGroupType, DT.Rows(i_Row)("qFundCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, DT.Rows(i_Row)("qCPCode").ToString, v_sMarriedDealOmni, CDbl(v_dSpecialRate), CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("Quantity"), DT.Rows(i_Row)("SettCurrency")) + CDec(DT.Rows(i_Row)("WSProfit"))
                     DT.Rows(i_Row)("OtherFee") = 0
-                    Dim v_sCountry As String = GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", DT.Rows(i_Row)("qCPCode").ToString, "")
-                    Dim v_dTaxRate As Decimal = GetTaxRateByTaxCodeNDate("BROFEEEQ", DtTradeDate.DateTime, v_sCountry, DT.Rows(i_Row)("qFundCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, DT.Rows(i_Row)("qCPCode").ToString)
+                    Dim v_sCountry As String = FendarenServices.UtilityService.GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", DT.Rows(i_Row)("qCPCode").ToString, "")
+                    Dim v_dTaxRate As Decimal = FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("BROFEEEQ", DtTradeDate.DateTime, v_sCountry, DT.Rows(i_Row)("qFundCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, DT.Rows(i_Row)("qCPCode").ToString)
                     ' VAT is charged on the brokerage fee alone. It is rounded to 2 decimals away
                     ' from zero, then to the settlement currency. Example: 150.25 at 0.07 gives
                     ' 10.5175, stored as 10.52.
-                    DT.Rows(i_Row)("VAT") = CurrencyRound(Math.Round((DT.Rows(i_Row)("BrokerageFee") * v_dTaxRate), 2, MidpointRounding.AwayFromZero), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("VAT") = FendarenServices.UtilityService.CurrencyRound(Math.Round((DT.Rows(i_Row)("BrokerageFee") * v_dTaxRate), 2, MidpointRounding.AwayFromZero), DT.Rows(i_Row)("SettCurrency"))
                     DT.Rows(i_Row)("GSTRevCharge") = 0
-                    DT.Rows(i_Row)("VATF") = GetCalVATF(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("SalesTax") = GetCalSalesTax(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("TransactionLevy") = GetCalTransactionLevy(v_sBuySell, v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("VATF") = FendarenServices.RadarStockService.GetCalVATF(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("SalesTax") = FendarenServices.RadarStockService.GetCalSalesTax(v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("TransactionLevy") = FendarenServices.RadarStockService.GetCalTransactionLevy(v_sBuySell, v_sGroupType, DT.Rows(i_Row)("qCPCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, CDbl(DT.Rows(i_Row)("Quantity") * CDec(DT.Rows(i_Row)("AlloPrice"))), v_dTotalQty, DT.Rows(i_Row)("SettCurrency"))
                 Else
                     ' With auto-calculation off, VAT is recomputed only after a manual edit of one
                     ' of these fee columns. It is still based on BrokerageFee alone.
                     If v_sColumnName = "BrokerageFee" Or v_sColumnName = "ClearingFee" Or v_sColumnName = "OtherFee" Then
-                        Dim v_sCountry As String = GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", DT.Rows(i_Row)("qCPCode").ToString, "")
-                        Dim v_dTaxRate As Decimal = GetTaxRateByTaxCodeNDate("BROFEEEQ", DtTradeDate.DateTime, v_sCountry, DT.Rows(i_Row)("qFundCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, DT.Rows(i_Row)("qCPCode").ToString)
-                        DT.Rows(i_Row)("VAT") = CurrencyRound(Math.Round((DT.Rows(i_Row)("BrokerageFee") * v_dTaxRate), 2, MidpointRounding.AwayFromZero), DT.Rows(i_Row)("SettCurrency"))
+                        Dim v_sCountry As String = FendarenServices.UtilityService.GetDesc("qCountry", "aaAAACounterPartySdf", "qCPCode", DT.Rows(i_Row)("qCPCode").ToString, "")
+                        Dim v_dTaxRate As Decimal = FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("BROFEEEQ", DtTradeDate.DateTime, v_sCountry, DT.Rows(i_Row)("qFundCode").ToString, DT.Rows(i_Row)("qStockCode").ToString, DT.Rows(i_Row)("qCPCode").ToString)
+                        DT.Rows(i_Row)("VAT") = FendarenServices.UtilityService.CurrencyRound(Math.Round((DT.Rows(i_Row)("BrokerageFee") * v_dTaxRate), 2, MidpointRounding.AwayFromZero), DT.Rows(i_Row)("SettCurrency"))
                         DT.Rows(i_Row)("GSTRevCharge") = 0
                     End If
                     ' Manually entered fees are brought to settlement-currency precision before
                     ' they are summed.
-                    DT.Rows(i_Row)("ClearingFee") = CurrencyRound(CDbl(DT.Rows(i_Row)("ClearingFee")), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("StampDuty") = CurrencyRound(CDbl(DT.Rows(i_Row)("StampDuty")), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("BrokerageFee") = CurrencyRound(CDbl(DT.Rows(i_Row)("BrokerageFee")), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("VAT") = CurrencyRound(CDbl(DT.Rows(i_Row)("VAT")), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("OtherFee") = CurrencyRound(CDbl(DT.Rows(i_Row)("OtherFee")), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("VATF") = CurrencyRound(CDbl(DT.Rows(i_Row)("VATF")), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("SalesTax") = CurrencyRound(CDbl(DT.Rows(i_Row)("SalesTax")), DT.Rows(i_Row)("SettCurrency"))
-                    DT.Rows(i_Row)("TransactionLevy") = CurrencyRound(CDbl(DT.Rows(i_Row)("TransactionLevy")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("ClearingFee") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("ClearingFee")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("StampDuty") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("StampDuty")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("BrokerageFee") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("BrokerageFee")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("VAT") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("VAT")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("OtherFee") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("OtherFee")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("VATF") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("VATF")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("SalesTax") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("SalesTax")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("TransactionLevy") = FendarenServices.UtilityService.CurrencyRound(CDbl(DT.Rows(i_Row)("TransactionLevy")), DT.Rows(i_Row)("SettCurrency"))
                 End If
 
                 ' Net is built from the unrounded Quantity * AlloPrice and rounded once. Example:
                 ' 10000 with fees of 50 gives -10050 for SP and 9950 otherwise.
                 If DT.Rows(i_Row)("qTrnCode") = "SP" Then
-                    DT.Rows(i_Row)("NetProceed") = CurrencyRound(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice")) + DT.Rows(i_Row)("BrokerageFee") + DT.Rows(i_Row)("ClearingFee") + DT.Rows(i_Row)("StampDuty") + DT.Rows(i_Row)("OtherFee") + DT.Rows(i_Row)("VAT") + DT.Rows(i_Row)("VATF") + DT.Rows(i_Row)("SalesTax") + DT.Rows(i_Row)("TransactionLevy"), DT.Rows(i_Row)("SettCurrency")) * -1
+                    DT.Rows(i_Row)("NetProceed") = FendarenServices.UtilityService.CurrencyRound(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice")) + DT.Rows(i_Row)("BrokerageFee") + DT.Rows(i_Row)("ClearingFee") + DT.Rows(i_Row)("StampDuty") + DT.Rows(i_Row)("OtherFee") + DT.Rows(i_Row)("VAT") + DT.Rows(i_Row)("VATF") + DT.Rows(i_Row)("SalesTax") + DT.Rows(i_Row)("TransactionLevy"), DT.Rows(i_Row)("SettCurrency")) * -1
                 Else
-                    DT.Rows(i_Row)("NetProceed") = CurrencyRound(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice")) - (DT.Rows(i_Row)("BrokerageFee") + DT.Rows(i_Row)("ClearingFee") + DT.Rows(i_Row)("StampDuty") + DT.Rows(i_Row)("OtherFee") + DT.Rows(i_Row)("VAT") + DT.Rows(i_Row)("VATF") + DT.Rows(i_Row)("SalesTax") + DT.Rows(i_Row)("TransactionLevy")), DT.Rows(i_Row)("SettCurrency"))
+                    DT.Rows(i_Row)("NetProceed") = FendarenServices.UtilityService.CurrencyRound(CDec(DT.Rows(i_Row)("Quantity")) * CDec(DT.Rows(i_Row)("AlloPrice")) - (DT.Rows(i_Row)("BrokerageFee") + DT.Rows(i_Row)("ClearingFee") + DT.Rows(i_Row)("StampDuty") + DT.Rows(i_Row)("OtherFee") + DT.Rows(i_Row)("VAT") + DT.Rows(i_Row)("VATF") + DT.Rows(i_Row)("SalesTax") + DT.Rows(i_Row)("TransactionLevy")), DT.Rows(i_Row)("SettCurrency"))
                 End If
 
                 If bPoolFundAllocation = True Then
                     ' A rate of 1 or more is multiplied and a rate below 1 is divided. So 4 and
                     ' 0.25 both turn 100 into 400 in the fund currency.
                     If DT.Rows(i_Row)("ERate") >= 1 Then
-                        DT.Rows(i_Row)("WSSettledValue") = CurrencyRound(DT.Rows(i_Row)("NetProceed") * DT.Rows(i_Row)("ERate"), GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
+                        DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") * DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
                     Else
-                        DT.Rows(i_Row)("WSSettledValue") = CurrencyRound(DT.Rows(i_Row)("NetProceed") / DT.Rows(i_Row)("ERate"), GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
+                        DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") / DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
                     End If
-                ElseIf CInt(GetCompanySetting("SettlementMode")) = 0 Then
+                ElseIf CInt(FendarenServices.UtilityService.GetCompanySetting("SettlementMode")) = 0 Then
                     DT.Rows(i_Row)("WSSettledValue") = 0
                 Else
                     If DT.Rows(i_Row)("ERate") >= 1 Then
-                        DT.Rows(i_Row)("WSSettledValue") = CurrencyRound(DT.Rows(i_Row)("NetProceed") * DT.Rows(i_Row)("ERate"), GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
+                        DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") * DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
                     Else
-                        DT.Rows(i_Row)("WSSettledValue") = CurrencyRound(DT.Rows(i_Row)("NetProceed") / DT.Rows(i_Row)("ERate"), GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
+                        DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") / DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
                     End If
                 End If
 

@@ -325,10 +325,10 @@ Public Class UcRSCancelOrder
                     ' Any code other than "SP" is shown as SELL.
                     If DT(0).qTrnCode = "SP" Then
                         CmbTranType.SelectedIndex = 0
-                        CmbTranType.BackColor = Drawing.Color.LightGreen
+                        CmbTranType.BackColor = System.Drawing.Color.LightGreen
                     Else
                         CmbTranType.SelectedIndex = 1
-                        CmbTranType.BackColor = Drawing.Color.LightPink
+                        CmbTranType.BackColor = System.Drawing.Color.LightPink
                     End If
 
                     TxtCP.Text = DT(0).qCPCode

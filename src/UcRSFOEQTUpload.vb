@@ -514,7 +514,7 @@ Public Class UcRSFOEQTUpload
                                         ByVal v_iCDOrder As Integer) As Boolean
         Try
             Dim EqtOrderTable As New DsProEqtFo.FoEqtPositionTrnDataTable
-            Dim BrokerTable As New DsSDFEquity._FoEqtFavBrokerPdfDataTable
+            Dim BrokerTable As New RS_SDFEquity.DsSDFEquity._FoEqtFavBrokerPdfDataTable
             Dim EqtBreachTable As New DsProRskMo._FoAAABreachAprTrnDataTable
             Dim EqtBreachDetailTable As New DsProRskMo._FoAAABreachDetailTrnDataTable
 

@@ -401,4 +401,14 @@ Partial Public Class UcRSOrderSingleFund
         End Try
     End Function
 
+    ' Called after a batch upload with the order table; its result is not read. Written from that
+    ' caller: the percentage of the fund that the listed stocks hold now (CPercent summed).
+    Private Function GetFundDP(ByVal v_DT As DataTable) As Double
+        Dim dTotal As Double = 0
+        For Each dr As DataRow In v_DT.Rows
+            If Not IsDBNull(dr("CPercent")) Then dTotal += CDbl(dr("CPercent"))
+        Next
+        Return dTotal
+    End Function
+
 End Class

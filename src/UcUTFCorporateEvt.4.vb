@@ -84,8 +84,8 @@ Partial Public Class UcUTFCorporateEvt
                 EditMode(True)
                 dtExDate.Focus()
 
-                sTmpEvtID = FormUnDeclareCorpEvt.m_qEvtID()
-                sStockCode = FormUnDeclareCorpEvt.m_StockCode()
+                sTmpEvtID = FormUnDeclareCorpEvt.m_qEvtID
+                sStockCode = FormUnDeclareCorpEvt.m_StockCode
 
                 Dim sqEqtLink As String = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("Exchange", "aaEqtSecurityPdf", "qEqtLink", sStockCode, "")
 

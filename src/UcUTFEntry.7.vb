@@ -106,7 +106,7 @@ Partial Public Class UcUTFEntry
         End Try
     End Sub
 
-    Private Sub gvOrderList_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
+    Private Sub gvOrderList_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles gvOrderList.RowStyle
         Try
             ' Only Remark "N" (azure) and "E" (yellow) are coloured. Other rows keep the default
             ' look.

@@ -144,7 +144,7 @@ Partial Public Class UcUTFHomeIncomeDistEvent
 
             ' The buttons stay disabled for the whole run so generation cannot be started twice.
             ' Both result branches re-enable them.
-            ControlsEnable(btnGenerate, btnResetStatus, btnList, False)
+            ControlsEnable({btnGenerate, btnResetStatus, btnList}, False)
             If GenerateIncomeDist(ErrMsg) = True Then
 
                 If ErrMsg <> "" Then
@@ -160,11 +160,11 @@ Partial Public Class UcUTFHomeIncomeDistEvent
                 End If
 
                 MsgBox("Process Done!", MsgBoxStyle.Information, "Generate Income Distribution")
-                ControlsEnable(btnGenerate, btnResetStatus, btnList, True)
+                ControlsEnable({btnGenerate, btnResetStatus, btnList}, True)
 
                 Call ListEvent(dtpGenExDate.EditValue)
             Else
-                ControlsEnable(btnGenerate, btnResetStatus, btnList, True)
+                ControlsEnable({btnGenerate, btnResetStatus, btnList}, True)
             End If
 
         Catch ex As SqlException
@@ -432,5 +432,235 @@ Partial Public Class UcUTFHomeIncomeDistEvent
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Total distribution is the taxable income plus non-taxable income and equalisation, less the
+    ''' non-allowable expenses; the net amount is that total less local, foreign and withholding tax.
+    ''' For example, 1,000 + 200 + 50 - 30 gives 1,220.00, and less 20, 10 and 40 gives 1,150.00.
+    ''' </summary>
+    Private Sub AutoCalc_NetDist(sender As Object, e As EventArgs) Handles calcDivEqualization.EditValueChanged, calcNonAllowExp.EditValueChanged, calcNonTaxInc.EditValueChanged, CalcWTHTaxAmt.EditValueChanged, _
+                                                                           calcTaxIncome.EditValueChanged, calcLocTaxation.EditValueChanged, calcForTaxation.EditValueChanged
+        Try
+            If bCalc = False Then Exit Sub
+
+            calcTotDist.Value = Math.Round(calcTaxIncome.Value + calcNonTaxInc.Value + calcDivEqualization.Value - calcNonAllowExp.Value, 2, MidpointRounding.AwayFromZero)
+            calcNetDist.Value = Math.Round(calcTotDist.Value - calcLocTaxation.Value - calcForTaxation.Value - CalcWTHTaxAmt.Value, 2, MidpointRounding.AwayFromZero)
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The distribution number is a whole number, so only digits and editing keys get through.
+    ''' </summary>
+    Private Sub txtDistNo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDistNo.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
+            e.Handled = True
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Clears the error icons of the event's validation rules for the controls given.
+    ''' </summary>
+    Private Sub RemoveControlValidateError(ByVal ParamArray v_objControl() As Object)
+        Try
+            For Each objControl As Object In v_objControl
+                DxValidationEvent.RemoveControlError(objControl)
+            Next
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub LoadCmb(ByVal v_ObjCmb As DevExpress.XtraEditors.LookUpEdit, Optional ByVal v_sKey As String = "")
+        Try
+            Select Case v_ObjCmb.Name
+                Case "cmbStockCode", "cmbManualStockCode", "cmbDailyStockCode"
+                    ModClientUtility.QuickCMBLoad("UTFSECURITYSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                Case "cmbDistType"
+                    ModClientUtility.QuickCMBLoad("UTFATTRIBUTESDF", v_ObjCmb, v_sKey, "AttributeCode = 'DistType'", Nothing, Nothing, Nothing, 0, 0)
+                Case "cmbCompanyID"
+                    ModClientUtility.QuickCMBLoad("COMPANYSDF", v_ObjCmb, v_sKey, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                Case "cmbEventID", "cmbManualEventID"
+                    ' The events of the Ex Date chosen on the same page.
+                    Dim dtEvent As RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistEventDataTable = FendarenServices.RadarUTFService.GetIncomeDistEventByExDate(IIf(v_ObjCmb Is cmbEventID, dtpGenExDate.EditValue, dtpManualExDate.EditValue))
+                    ModClientUtility.SetCMB(v_ObjCmb, dtEvent, "qEventID|qStockCode|Description", "Event ID|Stock Code|Description", "100|100|200", 0, 0)
+            End Select
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub CmbControl_ButtonPressed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+        Try
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
+                LoadCmb(sender)
+                sender.ShowPopup()
+            ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
+                sender.SetMyValue("")
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub CmbControl_ProcessNewValue(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ProcessNewValueEventArgs)
+        Try
+            If sender.Text IsNot Nothing Then
+                LoadCmb(sender, sender.Text)
+                sender.ShowPopup()
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the events of the Ex Date given, each with an unticked Select box for Generate, Reset
+    ''' and Cancel.
+    ''' </summary>
+    Private Sub ListEvent(ByVal v_dtExDate As Date)
+        Try
+            Dim dtEvent As RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistEventDataTable = FendarenServices.RadarUTFService.GetIncomeDistEventByExDate(v_dtExDate)
+            dtEvent.Columns.Add("Select", GetType(Boolean))
+            For Each dr As DataRow In dtEvent.Rows
+                dr("Select") = False
+            Next
+            gcGenIncDist.DataSource = dtEvent
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A new event (ID "N") takes the next distribution number of its stock.
+    ''' </summary>
+    Private Sub GetDistNo()
+        Try
+            If cmbEventID.Text <> "N" Then Exit Sub
+
+            Dim iDistNo As Integer = 0
+            Dim dtEvent As RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistEventDataTable = FendarenServices.RadarUTFService.GetIncomeDistEventByStock(cmbStockCode.EditValue)
+            For Each dr As DataRow In dtEvent.Rows
+                If IsNumeric(dr("DistNo").ToString) AndAlso CInt(dr("DistNo")) > iDistNo Then iDistNo = CInt(dr("DistNo"))
+            Next
+            txtDistNo.Text = CStr(iDistNo + 1)
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the declared event: a new one (ID "N") under a new event ID, a stored one over its row.
+    ''' On success r_sMsg holds the message shown to the user.
+    ''' </summary>
+    Private Function SaveEvent(ByRef r_sMsg As String) As Boolean
+        If Not DxValidationEvent.Validate() Then Return False
+
+        Dim dtEvent As RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistEventDataTable
+        Dim drEvent As RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistEventRow
+        If cmbEventID.Text = "N" Then
+            dtEvent = New RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistEventDataTable
+            drEvent = dtEvent.NewaaUTFIncomeDistEventRow
+            drEvent.qEventID = FendarenServices.UtilityService.GetFendarenRunNo("UID")
+        Else
+            dtEvent = FendarenServices.RadarUTFService.GetIncomeDistEventByID(cmbEventID.Text)
+            If dtEvent.Rows.Count = 0 Then
+                MessageBox.Show("Event " & cmbEventID.Text & " not found.", "Save Event Declaration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return False
+            End If
+            drEvent = dtEvent(0)
+        End If
+
+        With drEvent
+            .qStockCode = cmbStockCode.EditValue
+            .Description = txtDescription.Text
+            .DistType = cmbDistType.EditValue
+            .qCompanyID = cmbCompanyID.EditValue
+            .DistNo = txtDistNo.Text
+            .CashEPF = CmbCashEPF.Text
+            .EntitlementDate = dtpEntitlementDate.EditValue
+            .ExDate = dtpExDate.EditValue
+            .AccDate = dtpAccDate.EditValue
+            .PaymentDate = dtpPayDate.EditValue
+            .ReInvestDate = dtpReInvestDate.EditValue
+            .ReInvAccDate = dtpReInvAccDate.EditValue
+            .DistributionPerUnit = calcDistPerUnit.Value
+            .GrossDistPerUnit = calcGDistPerUnit.Value
+            .TaxRate = calcTaxRate.Value
+            .WTHTaxRate = CalcWTHTax.Value
+            .DividendEqualization = calcDivEqualization.Value
+            .TotalDistribution = calcTotDist.Value
+            .NAVBeforeDistribution = calcNAVBeforeDist.Value
+            .NewUnitPrice = calcNewUnitPrice.Value
+            .TaxableIncome = calcTaxIncome.Value
+            .NonAllowableExp = calcNonAllowExp.Value
+            .NetDistAmount = calcNetDist.Value
+            .NonTaxableInc = calcNonTaxInc.Value
+            .LocalTaxation = calcLocTaxation.Value
+            .ForeignTaxation = calcForTaxation.Value
+            .Status = txtStatus.Text
+            .ReinvestAmt = calcReInvestAmt.Value
+            .TotalUnits = calcTotUnits.Value
+            .ReinvestUnit = calcReinvestUnit.Value
+            .WTHTaxUnit = calcWTHTaxUnit.Value
+            .WTHTaxAmt = CalcWTHTaxAmt.Value
+        End With
+        If drEvent.RowState = DataRowState.Detached Then dtEvent.Rows.Add(drEvent)
+
+        FendarenServices.RadarUTFService.UpdateIncomeDistEvent(dtEvent)
+        r_sMsg = "Event " & drEvent.qEventID & " saved."
+        Return True
+    End Function
+
+    ''' <summary>The event IDs of the ticked rows of the list, joined with '|'.</summary>
+    Private Function SelectedEvents() As String
+        Dim sEvents As String = ""
+        For intI As Integer = 0 To gvGenIncDist.RowCount - 1
+            If gvGenIncDist.GetRowCellValue(intI, gccSelect) = True Then
+                sEvents = IIf(sEvents = "", "", sEvents & "|") & gvGenIncDist.GetRowCellValue(intI, gccEventID)
+            End If
+        Next
+        Return sEvents
+    End Function
+
+    ''' <summary>
+    ''' Generates the income distribution of the ticked events; r_sErrMsg carries the server's
+    ''' messages. False when nothing is ticked.
+    ''' </summary>
+    Private Function GenerateIncomeDist(ByRef r_sErrMsg As String) As Boolean
+        Dim sEvents As String = SelectedEvents()
+        If sEvents = "" Then
+            MessageBox.Show("No Record Selected!", "Generate Income Distribution", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End If
+        Return FendarenServices.RadarUTFService.GenerateIncomeDist(sEvents, r_sErrMsg)
+    End Function
+
+    ''' <summary>
+    ''' Reverses the generated income distribution of the ticked events; r_sErrMsg carries the
+    ''' server's messages. False when nothing is ticked.
+    ''' </summary>
+    Private Function ResetIncomeDist(ByRef r_sErrMsg As String) As Boolean
+        Dim sEvents As String = SelectedEvents()
+        If sEvents = "" Then
+            MessageBox.Show("No Record Selected!", "Reset Income Distribution", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End If
+        Return FendarenServices.RadarUTFService.ResetIncomeDist(sEvents, r_sErrMsg)
+    End Function
 
 End Class

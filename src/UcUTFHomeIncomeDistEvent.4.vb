@@ -119,6 +119,99 @@ Partial Public Class UcUTFHomeIncomeDistEvent
         End If
     End Sub
 
+    ''' <summary>
+    ''' Puts the chosen event into the grid as one line holding the event's dates and figures, both
+    ''' as the line's own amounts and as the Event_ amounts, for the user to split across funds.
+    ''' </summary>
+    Private Sub btnManualGenerate_Click(sender As Object, e As EventArgs) Handles btnManualGenerate.Click
+        Try
+            If DxValidationManual.Validate() Then
+                Dim dtEvent As RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistEventDataTable = FendarenServices.RadarUTFService.GetIncomeDistEventByID(cmbManualEventID.EditValue)
+                If dtEvent.Rows.Count = 0 Then
+                    MessageBox.Show("No event found!", "No Data", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
+
+                DTManualIncDist.Clear()
+                Dim dr As DataRow = DTManualIncDist.NewRow()
+                dr("RowNum") = 1
+                dr("TradeDate") = dtEvent(0).ExDate
+                dr("AccDate") = dtEvent(0).AccDate
+                dr("PayDate") = dtEvent(0).PaymentDate
+                ' Each amount column and its Event_ mirror start from the same event figure.
+                For Each sPair As String In {"UnitsBF=TotalUnits", "DistUnits=ReinvestUnit", "GrossProceed=TotalDistribution", "DistTaxableInc=TaxableIncome", "DistLocalTax=LocalTaxation", _
+                                             "DistForeignTax=ForeignTaxation", "DistNonAllowExp=NonAllowableExp", "DistNonTaxableInc=NonTaxableInc", "DistDE=DividendEqualization", _
+                                             "DistWTHTax=WTHTaxAmt", "NetProceed=NetDistAmount"}
+                    Dim sCol() As String = sPair.Split("="c)
+                    dr(sCol(0)) = dtEvent(0).Item(sCol(1))
+                    dr("Event_" & sCol(0)) = dtEvent(0).Item(sCol(1))
+                Next
+                DTManualIncDist.Rows.Add(dr)
+                gcIncDistManual.DataSource = DTManualIncDist
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds the rows of the first sheet of a workbook to the grid. The first row names the grid
+    ''' columns (qFundCode, TradeDate, AccDate, PayDate, DistMethod, DistUnits, ...); columns with
+    ''' other names are skipped.
+    ''' </summary>
+    Private Sub btnManualBatchUpload_Click(sender As Object, e As EventArgs) Handles btnManualBatchUpload.Click
+        Dim xlApp As Object = Nothing
+        Dim xlBook As Object = Nothing
+        Try
+            Dim dlg As New OpenFileDialog With {.Filter = "Excel Files|*.xls;*.xlsx"}
+            If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+            xlApp = CreateObject("Excel.Application")
+            xlBook = xlApp.Workbooks.Open(dlg.FileName)
+            Dim xlSheet As Object = xlBook.Worksheets(1)
+            Dim iRows As Integer = xlSheet.UsedRange.Rows.Count
+            Dim iCols As Integer = xlSheet.UsedRange.Columns.Count
+            For iRow As Integer = 2 To iRows
+                Dim dr As DataRow = DTManualIncDist.NewRow()
+                For iCol As Integer = 1 To iCols
+                    Dim sCol As String = CStr(xlSheet.Cells(1, iCol).Value)
+                    If DTManualIncDist.Columns.Contains(sCol) AndAlso Not IsNothing(xlSheet.Cells(iRow, iCol).Value) Then
+                        dr(sCol) = xlSheet.Cells(iRow, iCol).Value
+                    End If
+                Next
+                dr("RowNum") = DTManualIncDist.Rows.Count + 1
+                DTManualIncDist.Rows.Add(dr)
+            Next
+            gcIncDistManual.DataSource = DTManualIncDist
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        Finally
+            If xlBook IsNot Nothing Then xlBook.Close(False)
+            If xlApp IsNot Nothing Then xlApp.Quit()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' This runs on every text change, so the stock name is looked up on each keystroke.
+    ''' </summary>
+    Private Sub cmbManualStockCode_Validated(sender As Object, e As EventArgs) Handles cmbManualStockCode.TextChanged
+        Try
+            If cmbManualStockCode.Text = "" Then
+                MemoStockName.EditValue = ""
+            Else
+                MemoStockName.EditValue = FendarenServices.UtilityService.GetDesc("StockName", "aaAAASecuritySdf", "qStockCode", cmbManualStockCode.Text, "")
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
 #End Region
 
 #Region "Daily"

@@ -54,7 +54,7 @@ Partial Public Class UcUTFMatchingNew
                         Else
                             ' For a sale, units are negative, so flipping price times units gives
                             ' a positive gross. Example: 2 * -500 = -1000, giving 1000.
-                            FocusDt.GrossProceed = CurrencyRound(FocusDt.TranPrice * FocusDt.TranUnit, FocusDt.SettleCurrency) * -1
+                            FocusDt.GrossProceed = FendarenServices.UtilityService.CurrencyRound(FocusDt.TranPrice * FocusDt.TranUnit, FocusDt.SettleCurrency) * -1
                         End If
                     End If
 
@@ -65,7 +65,7 @@ Partial Public Class UcUTFMatchingNew
                         ' already has.
                         If cmbAccountType.EditValue <> "CASH" Then
                             Dim TmpdtCharges As New DataTable
-                            TmpdtCharges = GetUTFCommisionChargesRate(FocusDt.ValueDate, FocusDt.qStockCode, FocusDt.qAgentCode, FocusDt.qFundCode, FocusDt.qCampaignCode, FocusDt.GrossProceed, FocusDt.qTrnCode, True, FocusDt.UpfrontRate)
+                            TmpdtCharges = FendarenServices.RadarUTFService.GetUTFCommisionChargesRate(FocusDt.ValueDate, FocusDt.qStockCode, FocusDt.qAgentCode, FocusDt.qFundCode, FocusDt.qCampaignCode, FocusDt.GrossProceed, FocusDt.qTrnCode, True, FocusDt.UpfrontRate)
                             ' Charges are replaced only when exactly one rate row comes back;
                             ' otherwise the row keeps its existing charges.
                             If TmpdtCharges.Rows.Count = 1 Then
@@ -90,7 +90,7 @@ Partial Public Class UcUTFMatchingNew
                         FocusDt.TranUnit = iBuyCodeUnits * Math.Abs(GridView.GetFocusedRowCellValue("TranUnit"))
 
                         If iBuyCodeUnits <> 1 Then
-                            FocusDt.GrossProceed = CurrencyRound(FocusDt.TranPrice * FocusDt.TranUnit, FocusDt.SettleCurrency) * -1
+                            FocusDt.GrossProceed = FendarenServices.UtilityService.CurrencyRound(FocusDt.TranPrice * FocusDt.TranUnit, FocusDt.SettleCurrency) * -1
                             FocusDt.NetInvAmt = FocusDt.GrossProceed - (FocusDt.UpfrontCharge + FocusDt.UpfrontRebate + FocusDt.CpgUpFrAmt + FocusDt.BankCharges + FocusDt.ServiceFee + FocusDt.GSTAmount) * iBuyCodeMethod
                         End If
                     End If
@@ -100,13 +100,13 @@ Partial Public Class UcUTFMatchingNew
                         ' Bank charges and a directly typed GST amount do not trigger the tax
                         ' recalculation, so a typed GST is kept.
                         If e.Column.FieldName = "UpfrontCharge" Or e.Column.FieldName = "UpfrontRebate" Or e.Column.FieldName = "CpgUpFrAmt" Or e.Column.FieldName = "ServiceFee" Then
-                            Dim sCntry As String = GetDesc("qCountryID", "aaAAASecuritySdf", "qStockCode", cmbStockCode.EditValue, "")
+                            Dim sCntry As String = FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAASecuritySdf", "qStockCode", cmbStockCode.EditValue, "")
 
                             ' Tax applies the UPF rate to the three upfront parts and the USF rate
                             ' to the service fee. Each fixed amount is added only when its base is
                             ' non-zero, and each of the four parts is rounded separately in the
                             ' settlement currency.
-                            FocusDt.GSTAmount = CurrencyRound(((FocusDt.UpfrontCharge + FocusDt.UpfrontRebate + FocusDt.CpgUpFrAmt) * GetTaxRateByTaxCodeNDate("UPF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency) + CurrencyRound(IIf((FocusDt.UpfrontCharge + FocusDt.UpfrontRebate + FocusDt.CpgUpFrAmt) = 0, 0, GetTaxFixAmtByTaxCodeNDate("UPF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency) + CurrencyRound((FocusDt.ServiceFee * GetTaxRateByTaxCodeNDate("USF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency) + CurrencyRound(IIf(FocusDt.ServiceFee = 0, 0, GetTaxFixAmtByTaxCodeNDate("USF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency)
+                            FocusDt.GSTAmount = FendarenServices.UtilityService.CurrencyRound(((FocusDt.UpfrontCharge + FocusDt.UpfrontRebate + FocusDt.CpgUpFrAmt) * FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("UPF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency) + FendarenServices.UtilityService.CurrencyRound(IIf((FocusDt.UpfrontCharge + FocusDt.UpfrontRebate + FocusDt.CpgUpFrAmt) = 0, 0, FendarenServices.UtilityService.GetTaxFixAmtByTaxCodeNDate("UPF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency) + FendarenServices.UtilityService.CurrencyRound((FocusDt.ServiceFee * FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("USF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency) + FendarenServices.UtilityService.CurrencyRound(IIf(FocusDt.ServiceFee = 0, 0, FendarenServices.UtilityService.GetTaxFixAmtByTaxCodeNDate("USF", dtpValueDate.EditValue, sCntry, FocusDt.qFundCode, FocusDt.qStockCode, FocusDt.qCPCode)), FocusDt.SettleCurrency)
                         End If
 
                         FocusDt.NetInvAmt = FocusDt.GrossProceed - (FocusDt.UpfrontCharge + FocusDt.UpfrontRebate + FocusDt.CpgUpFrAmt + FocusDt.BankCharges + FocusDt.ServiceFee + FocusDt.GSTAmount) * iBuyCodeMethod
@@ -130,7 +130,7 @@ Partial Public Class UcUTFMatchingNew
                 Else
                     FocusDt.NetProceed = FocusDt.NetInvAmt
                 End If
-                If e.Column.FieldName = "ValueDate" Then FocusDt.SettleDate = GetUTFSettDate(FocusDt.qStockCode, FocusDt.qAgentCode, FocusDt.qTrnCode, FocusDt.ValueDate, 1)
+                If e.Column.FieldName = "ValueDate" Then FocusDt.SettleDate = FendarenServices.RadarUTFService.GetUTFSettDate(FocusDt.qStockCode, FocusDt.qAgentCode, FocusDt.qTrnCode, FocusDt.ValueDate, 1)
 
                 ' AcceptChanges marks every row Unchanged, so row state can no longer show which
                 ' rows were edited here.
@@ -208,7 +208,7 @@ Partial Public Class UcUTFMatchingNew
             ' value date.
             If dtpValueDate.EditValue IsNot Nothing AndAlso cmbStockCode.EditValue <> "" AndAlso Not Me.txtOrderID.Text = "" Then
                 ' Only the first code of a pair such as "UP|UN" is passed for the settlement date.
-                dtpSettleDate.EditValue = GetUTFSettDate(cmbStockCode.EditValue, "", Left(sTrnCode, 2), dtpValueDate.EditValue, 1)
+                dtpSettleDate.EditValue = FendarenServices.RadarUTFService.GetUTFSettDate(cmbStockCode.EditValue, "", Strings.Left(sTrnCode, 2), dtpValueDate.EditValue, 1)
                 GetUTFPrice()
                 LoadGrid()
             Else

@@ -769,7 +769,7 @@ Public Class UcUTFStockPrice
     ''' In Input mode a Buy Price edit is copied into Value Price for the focused row, matching the
     ''' remark label.
     ''' </summary>
-    Private Sub gvFundPrice_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    Private Sub gvFundPrice_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvFundPrice.CellValueChanged
         Try
             If e.Column.FieldName = "BuyPrice" And RGMode.SelectedIndex = 0 Then
                 gvFundPrice.SetFocusedRowCellValue(gccValuePrice, gvFundPrice.GetFocusedRowCellValue(gccBuyPrice))

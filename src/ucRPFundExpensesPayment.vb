@@ -66,8 +66,6 @@ Partial Public Class UcRPFundExpensesPayment
     Dim bEdit As Boolean
     Dim bSearch As Boolean
 
-    Dim strReady As String
-
     ''' <summary>
     ''' Both arrays are Nothing until assigned, so they must be set before any code indexes or loops
     ''' over them.

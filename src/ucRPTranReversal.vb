@@ -292,6 +292,12 @@ Public Class UcRPTranReversal
 
   End Sub
 
+  Private Sub GridView1_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    ' A tick in Selection changes the count of checked transactions that the footer shows and
+    ' btnReverse reads, so the summary is calculated again.
+    If e.Column.FieldName = "Selection" Then GridView1.UpdateTotalSummary()
+  End Sub
+
   Private Sub UcRPTranReversal_Load(sender As Object, e As EventArgs) Handles Me.Load
     Initialize()
   End Sub

@@ -53,13 +53,27 @@ Public MustInherit Class FendarenDataTable(Of TRow As DataRow)
         Return Me.Rows.GetEnumerator()
     End Function
 
+    ''' <summary>The rows as typed rows (a typed table's AsEnumerable; the two extensions a DataTable that is also an IEnumerable(Of TRow) offers are otherwise ambiguous).</summary>
+    Public Function AsEnumerable() As IEnumerable(Of TRow)
+        Return Me
+    End Function
+
     ''' <summary>
     ''' Reads the table as sent over a service call, keeping the columns the sender adds beyond
     ''' the typed ones (a look-up's fields) and each row's state.
     ''' </summary>
     Protected Overrides Sub ReadXmlSerializable(ByVal reader As Xml.XmlReader)
+        Dim element As XElement = CType(XNode.ReadFrom(reader), XElement)
         Dim received As New DataTable()
-        CType(received, Xml.Serialization.IXmlSerializable).ReadXml(reader)
+        Try
+            Using source As Xml.XmlReader = element.CreateReader()
+                source.MoveToContent()
+                CType(received, Xml.Serialization.IXmlSerializable).ReadXml(source)
+            End Using
+        Catch ex As InvalidOperationException
+            ' A table sent without columns holds no rows.
+            Return
+        End Try
         For Each column As DataColumn In received.Columns
             If Not Me.Columns.Contains(column.ColumnName) Then Me.Columns.Add(column.ColumnName, column.DataType)
         Next

@@ -31,4 +31,11 @@ Public Module PortfolioStore
         Return Filtered(result, columnValues)
     End Function
 
+    ''' <summary>The sum of the column over the store's rows of the table named that match the (column, value) pairs.</summary>
+    Public Function SumOf(ByVal tableName As String, ByVal column As String, ByVal ParamArray columnValues() As Object) As Decimal
+        Dim rows As DataTable = Listing(tableName, columnValues)
+        If Not rows.Columns.Contains(column) Then Return 0
+        Return rows.Rows.Cast(Of DataRow).Where(Function(r) IsNumeric(r(column))).Sum(Function(r) CDec(r(column)))
+    End Function
+
 End Module

@@ -2,13 +2,18 @@
 ''' <summary>
 ''' Answers SecurityService.Authentication with the result code the client reads: 0 unknown user
 ''' or wrong password, 2 locked, 3 inactive, 4 past its end date, 12 suspended, 11 dormant,
-''' 9 must change password (reset), 1 signed in. No licence or activation check is made.
+''' 9 must change password (reset), 1 signed in (logged as a Login event). No licence or activation check is made.
 ''' </summary>
 Public Module SignIn
 
     Public Function Authenticate(ByVal authentication As String, ByVal ipAddress As String, ByVal machineName As String, ByRef failMessage As String) As Integer
         failMessage = ""
-        Dim parts As String() = System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(authentication)).Split(New Char() {ControlChars.Tab}, 2)
+        Dim parts As String()
+        Try
+            parts = System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(authentication)).Split(New Char() {ControlChars.Tab}, 2)
+        Catch ex As FormatException
+            Return 0
+        End Try
         Dim userId As String = parts(0).Trim()
         Dim password As String = If(parts.Length > 1, parts(1), "")
         SyncLock Store.Table("_User")
@@ -26,6 +31,7 @@ Public Module SignIn
             If Flag(user, "Dormant") Then Return 11
             If Flag(user, "Reset") Then Return 9
             Store.Save(Changed(user, "LastLogin", Date.Now, "LoggedOn", True, "WrongPasswordCount", 0))
+            Store.Insert("_UserAuthenticationLog", "qAutEvent_ID", Store.NextNo("AUT"), "U_ID", user("U_ID"), "Event_Time", Date.Now, "Event_Type", "Login", "Event_Details", "Login successfully at " & ipAddress & " (" & machineName & ")", "IP_Address", ipAddress, "Machine_Name", machineName)
             Return 1
         End SyncLock
     End Function

@@ -50,13 +50,24 @@ Public Module Store
         Return RowsWhere(result, Function(row) Matches(row, columnValues))
     End Function
 
+    ''' <summary>Rows, in the order of the sort expression ("Event_Time DESC").</summary>
+    Public Function RowsSorted(Of T As DataTable)(ByVal result As T, ByVal sort As String, ByVal ParamArray columnValues() As Object) As T
+        Return RowsWhere(result, Function(row) Matches(row, columnValues), sort)
+    End Function
+
     ''' <summary>Fills the result with the store's rows of its table that the condition accepts.</summary>
-    Public Function RowsWhere(Of T As DataTable)(ByVal result As T, ByVal condition As Func(Of DataRow, Boolean)) As T
+    Public Function RowsWhere(Of T As DataTable)(ByVal result As T, ByVal condition As Func(Of DataRow, Boolean), Optional ByVal sort As String = "") As T
         SyncLock s_Lock
             Dim source As DataTable = Table(result.TableName)
-            Dim enforce As Boolean = result.DataSet IsNot Nothing AndAlso result.DataSet.EnforceConstraints
+            Dim ordered As IEnumerable(Of DataRow) = source.Rows.Cast(Of DataRow)
+            If sort <> "" Then
+                Try
+                    ordered = source.Select("", sort)
+                Catch ex As Exception
+                End Try
+            End If
             result.BeginLoadData()
-            For Each row As DataRow In source.Rows
+            For Each row As DataRow In ordered
                 If row.RowState = DataRowState.Deleted OrElse Not condition(row) Then Continue For
                 Dim target As DataRow = result.NewRow()
                 For Each column As DataColumn In result.Columns
@@ -177,9 +188,14 @@ Public Module Store
     ''' none); a condition of the form "AND column = 'value' ..." narrows the rows where it can be read.
     ''' </summary>
     Public Function Desc(ByVal field As String, ByVal tableName As String, ByVal keyColumn As String, ByVal keyValue As Object, Optional ByVal condition As String = "") As String
+        Return If(Find(field, tableName, keyColumn, keyValue, condition), "")
+    End Function
+
+    ''' <summary>As Desc, with Nothing when no row has the value.</summary>
+    Public Function Find(ByVal field As String, ByVal tableName As String, ByVal keyColumn As String, ByVal keyValue As Object, Optional ByVal condition As String = "") As String
         SyncLock s_Lock
             Dim store As DataTable = Table(tableName)
-            If Not store.Columns.Contains(field) OrElse Not store.Columns.Contains(keyColumn) Then Return ""
+            If Not store.Columns.Contains(field) OrElse Not store.Columns.Contains(keyColumn) Then Return Nothing
             Dim candidates As IEnumerable(Of DataRow) = store.Rows.Cast(Of DataRow)
             Dim filter As String = If(condition, "").Trim()
             If filter.StartsWith("AND ", StringComparison.OrdinalIgnoreCase) Then filter = filter.Substring(4)
@@ -192,19 +208,20 @@ Public Module Store
             For Each row As DataRow In candidates
                 If Same(row(keyColumn), keyValue) Then Return If(Text(row(field)), "")
             Next
-            Return ""
+            Return Nothing
         End SyncLock
     End Function
 
     ''' <summary>
-    ''' A look-up list: the fields ("A|B|...") of the store table's rows that meet the criteria (a
-    ''' condition the store can't read is left out) and whose key field (the first field unless
-    ''' named) starts with the key, sorted by orderBy or the key field.
+    ''' A look-up list: the fields ("A|B|..."; "*" for every field) of the store table's rows that
+    ''' meet the criteria (a condition the store can't read is left out) and whose key field (the
+    ''' first field unless named) starts with the key, sorted by orderBy or the key field.
     ''' </summary>
     Public Function LookUp(Of T As DataTable)(ByVal result As T, ByVal fieldList As String, ByVal tableName As String, ByVal key As String, ByVal criteria As String, ByVal keyField As String, ByVal orderBy As String) As T
         SyncLock s_Lock
             Dim source As DataTable = Table(tableName)
             Dim fields As String() = If(fieldList, "").Split("|"c).Select(Function(f) f.Trim()).Where(Function(f) source.Columns.Contains(f)).ToArray()
+            If If(fieldList, "").Trim() = "*" Then fields = source.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray()
             If String.IsNullOrEmpty(keyField) AndAlso fields.Length > 0 Then keyField = fields(0)
             For Each field As String In fields
                 If Not result.Columns.Contains(field) Then result.Columns.Add(field, source.Columns(field).DataType)
@@ -230,7 +247,7 @@ Public Module Store
 
     ''' <summary>The S_Value of the company setting (_Setting row) of that name, "" when none.</summary>
     Public Function Setting(ByVal name As String) As String
-        Return Desc("S_Value", "_Setting", "S_Name", name)
+        Return If(Find("S_Value", "_Setting", "S_Name", name), "")
     End Function
 
     ''' <summary>The next running number of the prefix: the prefix and eight digits.</summary>

@@ -6,7 +6,7 @@ Namespace CTM_WCFImportTran
             Inherits FendarenDataTable(Of CTMPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("CTMPositionTrn", "AllocationCommission", GetType(String), "AllocationGrossProceed", GetType(Decimal), "AllocationNetProceed", GetType(Decimal), "AllocationQuantity", GetType(Decimal), "Block_Commission", GetType(String), "Block_GrossProceed", GetType(Decimal), "Block_Quantity", GetType(Decimal), "ClearingFee", GetType(Decimal), "DealPrice", GetType(Decimal), "GST", GetType(String), "OtherFee", GetType(Decimal), "SettCurrency", GetType(String), "SettleDate", GetType(DateTime), "StampDuty", GetType(String), "TradeDate", GetType(DateTime), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String))
+                MyBase.New("CTMPositionTrn", "AllocationCommission", GetType(String), "AllocationGrossProceed", GetType(Decimal), "AllocationNetProceed", GetType(Decimal), "AllocationQuantity", GetType(Decimal), "Block_Commission", GetType(Decimal), "Block_GrossProceed", GetType(Decimal), "Block_Quantity", GetType(Decimal), "ClearingFee", GetType(Decimal), "DealPrice", GetType(Decimal), "GST", GetType(String), "OtherFee", GetType(Decimal), "SettCurrency", GetType(String), "SettleDate", GetType(DateTime), "StampDuty", GetType(String), "TradeDate", GetType(DateTime), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String))
             End Sub
 
             Public Function NewCTMPositionTrnRow() As CTMPositionTrnRow
@@ -57,11 +57,11 @@ Namespace CTM_WCFImportTran
                 End Set
             End Property
 
-            Public Property Block_Commission As String
+            Public Property Block_Commission As Decimal
                 Get
-                    Return GetValue(Of String)("Block_Commission")
+                    Return GetValue(Of Decimal)("Block_Commission")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("Block_Commission") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_AutoWizard
             Inherits FendarenDataTable(Of _AutoWizardGroupRow)
 
             Public Sub New()
-                MyBase.New("_AutoWizardGroup", "AWG_ID", GetType(String), "AWG_Title", GetType(String))
+                MyBase.New("_AutoWizardGroup", "AWG_ID", GetType(String), "AWG_Title", GetType(String), "AWG_TwoColumn", GetType(Int32))
             End Sub
 
             Public Function New_AutoWizardGroupRow() As _AutoWizardGroupRow
@@ -36,6 +36,15 @@ Namespace RS_AutoWizard
                 End Get
                 Set(ByVal value As String)
                     Me("AWG_Title") = value
+                End Set
+            End Property
+
+            Public Property AWG_TwoColumn As Integer
+                Get
+                    Return GetValue(Of Integer)("AWG_TwoColumn")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("AWG_TwoColumn") = value
                 End Set
             End Property
         End Class

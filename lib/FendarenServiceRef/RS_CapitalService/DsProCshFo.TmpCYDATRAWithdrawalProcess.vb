@@ -6,7 +6,7 @@ Namespace RS_CapitalService
             Inherits FendarenDataTable(Of TmpCYDATRAWithdrawalProcessRow)
 
             Public Sub New()
-                MyBase.New("TmpCYDATRAWithdrawalProcess", "ChequeDate", GetType(DateTime), "ChequeNo", GetType(String), "CustFeeTax", GetType(Decimal), "ExchgRateToMYR", GetType(Double), "ExpBankCharges", GetType(Decimal), "ExpBankChargesMYR", GetType(String), "ExpCustFee", GetType(Decimal), "ExpMaintenanceFee", GetType(Decimal), "ExpMngFee", GetType(Decimal), "ExpPerformanceFee", GetType(Decimal), "ExpWrapFee", GetType(Decimal), "GenFeeDate", GetType(String), "GrossAmountMYR", GetType(String), "GrossProceed", GetType(Decimal), "Inactive", GetType(String), "MiddleExchangeRate", GetType(Double), "MngFeeTax", GetType(Decimal), "NetAmountMYR", GetType(String), "NetProceed", GetType(Decimal), "NotificationDate", GetType(DateTime), "PayCurr", GetType(String), "PaymentMode", GetType(String), "PerfFeeTax", GetType(Decimal), "ProcessDate", GetType(DateTime), "qBatchID", GetType(String), "qFundCode", GetType(String), "qTempTrnID", GetType(String), "Remarks", GetType(String), "ReportDateOne", GetType(DateTime), "ReportDateTwo", GetType(DateTime), "SettCurr", GetType(String), "Status", GetType(String), "Type", GetType(String), "WrapFeeTax", GetType(Decimal))
+                MyBase.New("TmpCYDATRAWithdrawalProcess", "ChequeDate", GetType(DateTime), "ChequeNo", GetType(String), "CustFeeTax", GetType(Decimal), "ExchgRateToMYR", GetType(Double), "ExpBankCharges", GetType(Decimal), "ExpBankChargesMYR", GetType(String), "ExpCustFee", GetType(Decimal), "ExpMaintenanceFee", GetType(Decimal), "ExpMngFee", GetType(Decimal), "ExpPerformanceFee", GetType(Decimal), "ExpWrapFee", GetType(Decimal), "GenFeeDate", GetType(String), "GrossAmountMYR", GetType(String), "GrossProceed", GetType(Decimal), "HandlingChargesMYR", GetType(Decimal), "Inactive", GetType(String), "MiddleExchangeRate", GetType(Double), "MngFeeTax", GetType(Decimal), "NetAmountMYR", GetType(String), "NetProceed", GetType(Decimal), "NotificationDate", GetType(DateTime), "PayCurr", GetType(String), "PaymentMode", GetType(String), "PerfFeeTax", GetType(Decimal), "ProcessDate", GetType(DateTime), "qBatchID", GetType(String), "qFundCode", GetType(String), "qTempTrnID", GetType(String), "Remarks", GetType(String), "ReportDateOne", GetType(DateTime), "ReportDateTwo", GetType(DateTime), "SettCurr", GetType(String), "SSTAmountMYR", GetType(Decimal), "Status", GetType(String), "Type", GetType(String), "WrapFeeTax", GetType(Decimal))
             End Sub
 
             Public Function NewTmpCYDATRAWithdrawalProcessRow() As TmpCYDATRAWithdrawalProcessRow
@@ -72,6 +72,24 @@ Namespace RS_CapitalService
                 End Get
                 Set(ByVal value As String)
                     Me("ExpBankChargesMYR") = value
+                End Set
+            End Property
+
+            Public Property HandlingChargesMYR As Decimal
+                Get
+                    Return GetValue(Of Decimal)("HandlingChargesMYR")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("HandlingChargesMYR") = value
+                End Set
+            End Property
+
+            Public Property SSTAmountMYR As Decimal
+                Get
+                    Return GetValue(Of Decimal)("SSTAmountMYR")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("SSTAmountMYR") = value
                 End Set
             End Property
 

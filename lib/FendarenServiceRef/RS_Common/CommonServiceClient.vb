@@ -72,8 +72,8 @@ Namespace RS_Common
             Channel.AuditLogManual(insert, p2, p3, cyberbos, u_id, GetIPAddress)
         End Sub
 
-        Public Function ExecuteSP(ByVal sp_QueryResultSetPaging As String, ByVal page As String, Optional ByVal strSPName As String = "", Optional ByVal strFields As String = "", Optional ByVal strWhere As String = "") As String Implements ICommonService.ExecuteSP
-            Return Channel.ExecuteSP(sp_QueryResultSetPaging, page, strSPName, strFields, strWhere)
+        Public Function ExecuteSP(ByVal spName As String, ByVal paramList As String()) As DataSet Implements ICommonService.ExecuteSP
+            Return Channel.ExecuteSP(spName, paramList)
         End Function
 
         Public Sub ImportXenosCycle1() Implements ICommonService.ImportXenosCycle1

@@ -36,7 +36,7 @@ Namespace RS_Common
         <OperationContract()>
         Sub AuditLogManual(ByVal insert As String, ByVal p2 As String, ByVal p3 As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String)
         <OperationContract()>
-        Function ExecuteSP(ByVal sp_QueryResultSetPaging As String, ByVal page As String, Optional ByVal strSPName As String = "", Optional ByVal strFields As String = "", Optional ByVal strWhere As String = "") As String
+        Function ExecuteSP(ByVal spName As String, ByVal paramList As String()) As DataSet
         <OperationContract()>
         Sub ImportXenosCycle1()
         <OperationContract()>

@@ -6,7 +6,7 @@ Namespace RS_Lodgement
             Inherits FendarenDataTable(Of Lod_CovenantsRow)
 
             Public Sub New()
-                MyBase.New("Lod_Covenants", "CovenantCode", GetType(String))
+                MyBase.New("Lod_Covenants", "CovenantCode", GetType(String), "Branch", GetType(String), "ContractId", GetType(String), "CovBusinessCode", GetType(String), "CovenantEffectiveFrom", GetType(DateTime), "CovenantSignedDate", GetType(DateTime), "Deleted", GetType(Boolean), "LastKeyInBy", GetType(String), "LastKeyInDate", GetType(DateTime))
             End Sub
 
             Public Function NewLod_CovenantsRow() As Lod_CovenantsRow
@@ -27,6 +27,78 @@ Namespace RS_Lodgement
                 End Get
                 Set(ByVal value As String)
                     Me("CovenantCode") = value
+                End Set
+            End Property
+
+            Public Property Branch As String
+                Get
+                    Return GetValue(Of String)("Branch")
+                End Get
+                Set(ByVal value As String)
+                    Me("Branch") = value
+                End Set
+            End Property
+
+            Public Property ContractId As String
+                Get
+                    Return GetValue(Of String)("ContractId")
+                End Get
+                Set(ByVal value As String)
+                    Me("ContractId") = value
+                End Set
+            End Property
+
+            Public Property CovBusinessCode As String
+                Get
+                    Return GetValue(Of String)("CovBusinessCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("CovBusinessCode") = value
+                End Set
+            End Property
+
+            Public Property CovenantEffectiveFrom As Date
+                Get
+                    Return GetValue(Of Date)("CovenantEffectiveFrom")
+                End Get
+                Set(ByVal value As Date)
+                    Me("CovenantEffectiveFrom") = value
+                End Set
+            End Property
+
+            Public Property CovenantSignedDate As Date
+                Get
+                    Return GetValue(Of Date)("CovenantSignedDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("CovenantSignedDate") = value
+                End Set
+            End Property
+
+            Public Property Deleted As Boolean
+                Get
+                    Return GetValue(Of Boolean)("Deleted")
+                End Get
+                Set(ByVal value As Boolean)
+                    Me("Deleted") = value
+                End Set
+            End Property
+
+            Public Property LastKeyInBy As String
+                Get
+                    Return GetValue(Of String)("LastKeyInBy")
+                End Get
+                Set(ByVal value As String)
+                    Me("LastKeyInBy") = value
+                End Set
+            End Property
+
+            Public Property LastKeyInDate As Date
+                Get
+                    Return GetValue(Of Date)("LastKeyInDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("LastKeyInDate") = value
                 End Set
             End Property
         End Class

@@ -6,7 +6,7 @@ Namespace RS_OmgeoAdapter
             Inherits FendarenDataTable(Of FoEqtPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("FoEqtPositionTrn")
+                MyBase.New("FoEqtPositionTrn", "qFundCode", GetType(String), "qStockCode", GetType(String), "OmgeoFlag", GetType(String))
             End Sub
 
             Public Function NewFoEqtPositionTrnRow() As FoEqtPositionTrnRow
@@ -20,6 +20,33 @@ Namespace RS_OmgeoAdapter
             Friend Sub New(ByVal builder As DataRowBuilder)
                 MyBase.New(builder)
             End Sub
+
+            Public Property qFundCode As String
+                Get
+                    Return GetValue(Of String)("qFundCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("qFundCode") = value
+                End Set
+            End Property
+
+            Public Property qStockCode As String
+                Get
+                    Return GetValue(Of String)("qStockCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("qStockCode") = value
+                End Set
+            End Property
+
+            Public Property OmgeoFlag As String
+                Get
+                    Return GetValue(Of String)("OmgeoFlag")
+                End Get
+                Set(ByVal value As String)
+                    Me("OmgeoFlag") = value
+                End Set
+            End Property
         End Class
 
     End Class

@@ -6,11 +6,11 @@ Namespace RS_OmgeoAdapter
     <ServiceContract()>
     Partial Public Interface IOmgeoService
         <OperationContract()>
-        Function GetBlockReferences(ByVal ToArray As String, ByVal trdTyp As String, ByVal MachineName As String, ByVal IsTradeBlocked As Boolean, ByVal tradeType As String) As Boolean
+        Function GetBlockReferences(ByVal blockReferences As String(), ByVal tradeType As String, ByVal machineName As String, ByRef isTradeBlocked As Boolean, ByVal productType As String) As Boolean
         <OperationContract()>
-        Function GetBondTrades(ByVal MF As String) As dsProBndFo.FoBndPositionTrnDataTable
+        Function GetBondTrades(ByVal OmgeoFlag As String) As dsProBndFo.FoBndPositionTrnDataTable
         <OperationContract()>
-        Function GetEquityTrades(ByVal MF As String) As DsProEqtFo.FoEqtPositionTrnDataTable
+        Function GetEquityTrades(ByVal OmgeoFlag As String) As DsProEqtFo.FoEqtPositionTrnDataTable
         <OperationContract()>
         Function IsSystemReady() As Boolean
     End Interface

@@ -12,16 +12,16 @@ Namespace RS_OmgeoAdapter
             MyBase.New(binding, remoteAddress)
         End Sub
 
-        Public Function GetBlockReferences(ByVal ToArray As String, ByVal trdTyp As String, ByVal MachineName As String, ByVal IsTradeBlocked As Boolean, ByVal tradeType As String) As Boolean Implements IOmgeoService.GetBlockReferences
-            Return Channel.GetBlockReferences(ToArray, trdTyp, MachineName, IsTradeBlocked, tradeType)
+        Public Function GetBlockReferences(ByVal blockReferences As String(), ByVal tradeType As String, ByVal machineName As String, ByRef isTradeBlocked As Boolean, ByVal productType As String) As Boolean Implements IOmgeoService.GetBlockReferences
+            Return Channel.GetBlockReferences(blockReferences, tradeType, machineName, isTradeBlocked, productType)
         End Function
 
-        Public Function GetBondTrades(ByVal MF As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IOmgeoService.GetBondTrades
-            Return Channel.GetBondTrades(MF)
+        Public Function GetBondTrades(ByVal OmgeoFlag As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IOmgeoService.GetBondTrades
+            Return Channel.GetBondTrades(OmgeoFlag)
         End Function
 
-        Public Function GetEquityTrades(ByVal MF As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IOmgeoService.GetEquityTrades
-            Return Channel.GetEquityTrades(MF)
+        Public Function GetEquityTrades(ByVal OmgeoFlag As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IOmgeoService.GetEquityTrades
+            Return Channel.GetEquityTrades(OmgeoFlag)
         End Function
 
         Public Function IsSystemReady() As Boolean Implements IOmgeoService.IsSystemReady

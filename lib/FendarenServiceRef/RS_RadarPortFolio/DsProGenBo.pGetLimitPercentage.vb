@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of pGetLimitPercentageRow)
 
             Public Sub New()
-                MyBase.New("pGetLimitPercentage", "LimitPercentage", GetType(Int32), "LimitType", GetType(String), "ABFCorpEvent", GetType(String), "Counts", GetType(String), "Description", GetType(String), "Max", GetType(String), "Min", GetType(String))
+                MyBase.New("pGetLimitPercentage", "LimitPercentage", GetType(Decimal), "LimitType", GetType(String), "ABFCorpEvent", GetType(String))
             End Sub
 
             Public Function NewpGetLimitPercentageRow() As pGetLimitPercentageRow
@@ -21,11 +21,11 @@ Namespace RS_RadarPortFolio
                 MyBase.New(builder)
             End Sub
 
-            Public Property LimitPercentage As Integer
+            Public Property LimitPercentage As Decimal
                 Get
-                    Return GetValue(Of Integer)("LimitPercentage")
+                    Return GetValue(Of Decimal)("LimitPercentage")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("LimitPercentage") = value
                 End Set
             End Property

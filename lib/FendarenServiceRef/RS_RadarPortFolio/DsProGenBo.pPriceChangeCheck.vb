@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of pPriceChangeCheckRow)
 
             Public Sub New()
-                MyBase.New("pPriceChangeCheck", "ABFChange", GetType(String), "Alert", GetType(String), "Description", GetType(String), "MV_1", GetType(String), "PriceChangeFC", GetType(String), "PriceChangeSC", GetType(String), "PriceFC_1", GetType(String), "PriceFC_2", GetType(String), "PriceSC_1", GetType(String), "PriceSC_2", GetType(String), "ValGain_2", GetType(String), "qAssetClass", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("pPriceChangeCheck", "ABFChange", GetType(Decimal), "Alert", GetType(String), "Description", GetType(String), "MV_1", GetType(Decimal), "PriceChangeFC", GetType(Decimal), "PriceChangeSC", GetType(Decimal), "PriceFC_1", GetType(Decimal), "PriceFC_2", GetType(Decimal), "PriceSC_1", GetType(Decimal), "PriceSC_2", GetType(Decimal), "ValGain_2", GetType(Decimal), "qAssetClass", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function NewpPriceChangeCheckRow() As pPriceChangeCheckRow

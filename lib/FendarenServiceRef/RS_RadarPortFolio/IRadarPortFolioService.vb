@@ -88,6 +88,8 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Function GetFoAAAInstructionTrnByID(ByVal qInstructionID As String) As DsProGenFo.FoAAAInstructionTrnDataTable
         <OperationContract()>
+        Function GetFoAAAInstructionTrnByStatus() As DsProGenFo.FoAAAInstructionTrnDataTable
+        <OperationContract()>
         Function GetFoAAAInstructionTrnByMultipleID(ByVal RepID As String) As DsProGenFo.FoAAAInstructionTrnDataTable
         <OperationContract()>
         Sub GetFPXEMandateRecord()
@@ -230,7 +232,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Sub UpdateSettlementTrnBySettleIDForCshMaturity(ByVal SettleID As String, ByVal AdjNewProcess As Double)
         <OperationContract()>
-        Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String, ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean
+        Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean
         <OperationContract()>
         Function UpdateSettleTranByDate(ByVal DT As DsProGenBo.BoAAASettlementTrnDataTable) As Boolean
         <OperationContract()>

@@ -176,6 +176,10 @@ Namespace RS_RadarPortFolio
             Return Channel.GetFoAAAInstructionTrnByID(qInstructionID)
         End Function
 
+        Public Function GetFoAAAInstructionTrnByStatus() As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrnByStatus
+            Return Channel.GetFoAAAInstructionTrnByStatus()
+        End Function
+
         Public Function GetFoAAAInstructionTrnByMultipleID(ByVal RepID As String) As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrnByMultipleID
             Return Channel.GetFoAAAInstructionTrnByMultipleID(RepID)
         End Function
@@ -460,7 +464,7 @@ Namespace RS_RadarPortFolio
             Channel.UpdateSettlementTrnBySettleIDForCshMaturity(SettleID, AdjNewProcess)
         End Sub
 
-        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String, ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
+        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
             Return Channel.UpdateSettlementTrnbyTrnID(arrHdr, arg1, placedDate, arg3, arg4, arg5)
         End Function
 

@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of aaAAASqlEnqSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAASqlEnqSdf", "Description", GetType(String), "EnqCondition", GetType(String), "EnqSelect", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "PivotGridLayout", GetType(String), "qEnqScriptID", GetType(String), "StoreProcParams", GetType(String))
+                MyBase.New("aaAAASqlEnqSdf", "Description", GetType(String), "EnqCondition", GetType(String), "EnqSelect", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "PivotGridLayout", GetType(Byte()), "qEnqScriptID", GetType(String), "StoreProcParams", GetType(String))
             End Sub
 
             Public Function NewaaAAASqlEnqSdfRow() As aaAAASqlEnqSdfRow
@@ -66,11 +66,11 @@ Namespace RS_RadarPortFolio
                 End Set
             End Property
 
-            Public Property PivotGridLayout As String
+            Public Property PivotGridLayout As Byte()
                 Get
-                    Return GetValue(Of String)("PivotGridLayout")
+                    Return GetValue(Of Byte())("PivotGridLayout")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Byte())
                     Me("PivotGridLayout") = value
                 End Set
             End Property

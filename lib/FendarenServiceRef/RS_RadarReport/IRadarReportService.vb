@@ -6,6 +6,8 @@ Namespace RS_RadarReport
     <ServiceContract()>
     Partial Public Interface IRadarReportService
         <OperationContract()>
+        Function GetConnectionInfo() As String()
+        <OperationContract()>
         Function GetProcSetting(ByVal cmbProcName As String) As dsClReportWizard.aaAAARptUserRptProcSettingDataTable
         <OperationContract()>
         Function GetDynamicReportData(ByVal p1 As Integer, ByVal fn_GetMonthEndDate As String, ByVal p3 As String, ByVal p4 As String, ByVal GetBoBizDate As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String) As DataTable
@@ -17,8 +19,6 @@ Namespace RS_RadarReport
         Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As DataTable
         <OperationContract()>
         Sub CollateParamUpdateInsert(ByVal iTaskID As Integer, ByVal txtTaskName As String, ByVal sStandardParam As String, ByVal sType As String, ByVal sSubSearch As String, ByVal sDefValue As String, ByVal sCaption As String, ByVal cmbMailGroup As String, ByVal u_id As String, ByVal TabPage As String, ByVal sParam As String, ByVal i As Integer, ByVal Add As String, ByVal j As Integer, ByVal sOriTaskName As String)
-        <OperationContract()>
-        Function GetConnectionInfo() As String
         <OperationContract()>
         Function GetReportTemplateByName(ByVal v_sRptName As String) As dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable
         <OperationContract()>
@@ -44,9 +44,9 @@ Namespace RS_RadarReport
         <OperationContract()>
         Function GetReportWizardTreeWithPermission(ByVal u_id As String) As dsClReportWizard._ReportWizardTreeDataTable
         <OperationContract()>
-        Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As String
+        Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As ExportSupportJobStatus
         <OperationContract()>
-        Function GetExportSupportJobStatus(ByVal sJobId As String) As String
+        Function GetExportSupportJobStatus(ByVal sJobId As String) As ExportSupportJobStatus
         <OperationContract()>
         Sub CleanupExportSupportJobFile(ByVal jobId As String, ByVal g_CurrentCompanyID As String)
         <OperationContract()>
@@ -58,7 +58,7 @@ Namespace RS_RadarReport
         <OperationContract()>
         Sub SaveReportGroup(ByVal dtGroup As dsSDFGeneral._ReportWizardTreeDataTable, ByVal dtList As DataTable)
         <OperationContract()>
-        Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As DataTable
+        Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable
         <OperationContract()>
         Sub UpdateRptType(ByVal cmbRptType As String, ByVal txtRptTypeDesc As String, ByVal TableName As String)
         <OperationContract()>

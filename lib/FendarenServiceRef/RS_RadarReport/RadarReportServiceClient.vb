@@ -12,6 +12,10 @@ Namespace RS_RadarReport
             MyBase.New(binding, remoteAddress)
         End Sub
 
+        Public Function GetConnectionInfo() As String() Implements IRadarReportService.GetConnectionInfo
+            Return Channel.GetConnectionInfo()
+        End Function
+
         Public Function GetProcSetting(ByVal cmbProcName As String) As dsClReportWizard.aaAAARptUserRptProcSettingDataTable Implements IRadarReportService.GetProcSetting
             Return Channel.GetProcSetting(cmbProcName)
         End Function
@@ -35,10 +39,6 @@ Namespace RS_RadarReport
         Public Sub CollateParamUpdateInsert(ByVal iTaskID As Integer, ByVal txtTaskName As String, ByVal sStandardParam As String, ByVal sType As String, ByVal sSubSearch As String, ByVal sDefValue As String, ByVal sCaption As String, ByVal cmbMailGroup As String, ByVal u_id As String, ByVal TabPage As String, ByVal sParam As String, ByVal i As Integer, ByVal Add As String, ByVal j As Integer, ByVal sOriTaskName As String) Implements IRadarReportService.CollateParamUpdateInsert
             Channel.CollateParamUpdateInsert(iTaskID, txtTaskName, sStandardParam, sType, sSubSearch, sDefValue, sCaption, cmbMailGroup, u_id, TabPage, sParam, i, Add, j, sOriTaskName)
         End Sub
-
-        Public Function GetConnectionInfo() As String Implements IRadarReportService.GetConnectionInfo
-            Return Channel.GetConnectionInfo()
-        End Function
 
         Public Function GetReportTemplateByName(ByVal v_sRptName As String) As dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable Implements IRadarReportService.GetReportTemplateByName
             Return Channel.GetReportTemplateByName(v_sRptName)
@@ -118,11 +118,11 @@ Namespace RS_RadarReport
             Return Channel.GetReportWizardTreeWithPermission(u_id)
         End Function
 
-        Public Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As String Implements IRadarReportService.StartExportSupportJob
+        Public Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As ExportSupportJobStatus Implements IRadarReportService.StartExportSupportJob
             Return Channel.StartExportSupportJob(v_sFundCode, v_dtLstValDate, v_dtValDate, g_CurrentCompanyID, sStartedBy)
         End Function
 
-        Public Function GetExportSupportJobStatus(ByVal sJobId As String) As String Implements IRadarReportService.GetExportSupportJobStatus
+        Public Function GetExportSupportJobStatus(ByVal sJobId As String) As ExportSupportJobStatus Implements IRadarReportService.GetExportSupportJobStatus
             Return Channel.GetExportSupportJobStatus(sJobId)
         End Function
 
@@ -146,7 +146,7 @@ Namespace RS_RadarReport
             Channel.SaveReportGroup(dtGroup, dtList)
         End Sub
 
-        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As DataTable Implements IRadarReportService.GetRptDataDependencyList
+        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable Implements IRadarReportService.GetRptDataDependencyList
             Return Channel.GetRptDataDependencyList(Replace, p2)
         End Function
 

@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of aaAAARepWizSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAARepWizSdf", "ArrCaption", GetType(String), "ArrCtlType", GetType(String), "ArrDefValue", GetType(Decimal), "ArrParamName", GetType(String), "RepDesc", GetType(String), "RptPath", GetType(String), "SubSearchInfo", GetType(String), "Visible", GetType(Boolean), "qRepID", GetType(String))
+                MyBase.New("aaAAARepWizSdf", "ArrCaption", GetType(String), "ArrCtlType", GetType(String), "ArrDefValue", GetType(String), "ArrParamName", GetType(String), "RepDesc", GetType(String), "RptPath", GetType(String), "SubSearchInfo", GetType(String), "Visible", GetType(String), "qRepID", GetType(String))
             End Sub
 
             Public Function NewaaAAARepWizSdfRow() As aaAAARepWizSdfRow
@@ -39,11 +39,11 @@ Namespace RS_RadarReport
                 End Set
             End Property
 
-            Public Property ArrDefValue As Decimal
+            Public Property ArrDefValue As String
                 Get
-                    Return GetValue(Of Decimal)("ArrDefValue")
+                    Return GetValue(Of String)("ArrDefValue")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("ArrDefValue") = value
                 End Set
             End Property
@@ -84,11 +84,11 @@ Namespace RS_RadarReport
                 End Set
             End Property
 
-            Public Property Visible As Boolean
+            Public Property Visible As String
                 Get
-                    Return GetValue(Of Boolean)("Visible")
+                    Return GetValue(Of String)("Visible")
                 End Get
-                Set(ByVal value As Boolean)
+                Set(ByVal value As String)
                     Me("Visible") = value
                 End Set
             End Property

@@ -6,16 +6,20 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of aaAAARptDataDependencyListRow)
 
             Public Sub New()
-                MyBase.New("aaAAARptDataDependencyList")
+                MyBase.New("aaAAARptDataDependencyList", "qRptName", GetType(String), "sp_Name", GetType(String))
             End Sub
 
             Public Function NewaaAAARptDataDependencyListRow() As aaAAARptDataDependencyListRow
                 Return CType(NewRow(), aaAAARptDataDependencyListRow)
             End Function
 
-            Public Sub AddaaAAARptDataDependencyListRow(ByVal row As aaAAARptDataDependencyListRow)
-                Rows.Add(row)
-            End Sub
+            Public Function AddaaAAARptDataDependencyListRow(ByVal qRptName As String, ByVal sp_Name As String) As aaAAARptDataDependencyListRow
+               Dim row As aaAAARptDataDependencyListRow = NewaaAAARptDataDependencyListRow()
+               row.qRptName = qRptName
+               row.sp_Name = sp_Name
+               Rows.Add(row)
+               Return row
+            End Function
         End Class
 
         Public Class aaAAARptDataDependencyListRow
@@ -24,6 +28,24 @@ Namespace RS_RadarReport
             Friend Sub New(ByVal builder As DataRowBuilder)
                 MyBase.New(builder)
             End Sub
+
+            Public Property qRptName As String
+                Get
+                    Return GetValue(Of String)("qRptName")
+                End Get
+                Set(ByVal value As String)
+                    Me("qRptName") = value
+                End Set
+            End Property
+
+            Public Property sp_Name As String
+                Get
+                    Return GetValue(Of String)("sp_Name")
+                End Get
+                Set(ByVal value As String)
+                    Me("sp_Name") = value
+                End Set
+            End Property
         End Class
 
     End Class

@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of BoAAAPositionMstHstSelectByStockViewRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionMstHstSelectByStockView", "AveragePriceSC", GetType(Double), "AvgCost", GetType(Decimal), "CostFC", GetType(String), "CostSC", GetType(Double), "FundCurrency", GetType(String), "FundName", GetType(String), "MarketValueFC", GetType(String), "MarketValueSC", GetType(Double), "PriceCurr", GetType(Double), "qFundCode", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Double), "AccruedInterest", GetType(Decimal), "MVP", GetType(String), "NAV", GetType(Decimal), "PVBP", GetType(String), "PurchaseYTM", GetType(Decimal), "SBLUnit", GetType(Decimal), "Tenor", GetType(String), "UnGnLP", GetType(String), "ValueYTM", GetType(Decimal))
+                MyBase.New("BoAAAPositionMstHstSelectByStockView", "AveragePriceSC", GetType(Double), "AvgCost", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Double), "FundCurrency", GetType(String), "FundName", GetType(String), "MarketValueFC", GetType(Decimal), "MarketValueSC", GetType(Double), "PriceCurr", GetType(Double), "qFundCode", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Double), "AccruedInterest", GetType(Decimal), "MVP", GetType(String), "NAV", GetType(Decimal), "PVBP", GetType(String), "PurchaseYTM", GetType(Decimal), "SBLUnit", GetType(Decimal), "Tenor", GetType(String), "UnGnLP", GetType(String), "ValueYTM", GetType(Decimal))
             End Sub
 
             Public Function NewBoAAAPositionMstHstSelectByStockViewRow() As BoAAAPositionMstHstSelectByStockViewRow
@@ -39,11 +39,11 @@ Namespace RS_RadarStock
                 End Set
             End Property
 
-            Public Property CostFC As String
+            Public Property CostFC As Decimal
                 Get
-                    Return GetValue(Of String)("CostFC")
+                    Return GetValue(Of Decimal)("CostFC")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("CostFC") = value
                 End Set
             End Property
@@ -75,11 +75,11 @@ Namespace RS_RadarStock
                 End Set
             End Property
 
-            Public Property MarketValueFC As String
+            Public Property MarketValueFC As Decimal
                 Get
-                    Return GetValue(Of String)("MarketValueFC")
+                    Return GetValue(Of Decimal)("MarketValueFC")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("MarketValueFC") = value
                 End Set
             End Property

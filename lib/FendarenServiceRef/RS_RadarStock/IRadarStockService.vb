@@ -144,6 +144,8 @@ Namespace RS_RadarStock
         <OperationContract()>
         Function GetFundCashAvailable(ByVal FundCode As String, ByVal Sec As String) As Decimal
         <OperationContract()>
+        Function GetFundWithdrawalList() As DsProEqtFo.sp_PoolWithdrawalListDataTable
+        <OperationContract()>
         Function GetFundsByFundGrp(ByVal ChkCmbMng As String) As DataTable
         <OperationContract()>
         Function GetFundsByManager(ByVal ChkCmbMng As String) As DataTable
@@ -243,6 +245,10 @@ Namespace RS_RadarStock
         Function GetPoolOrderSummary() As DsProEqtFo.PoolOrderSummaryDataTable
         <OperationContract()>
         Function GetFoEqtBatchTrn() As DsProEqtFo.FoEqtBatchTrnDataTable
+        <OperationContract()>
+        Function GetFoEqtPositionTrn_Instruction() As DsProEqtFo.FoEqtPositionTrn_InstructionDataTable
+        <OperationContract()>
+        Function GetFoBndPositionTrn_Instruction() As DsProEqtFo.FoBndPositionTrn_InstructionDataTable
     End Interface
 
 End Namespace

@@ -288,6 +288,10 @@ Namespace RS_RadarStock
             Return Channel.GetFundCashAvailable(FundCode, Sec)
         End Function
 
+        Public Function GetFundWithdrawalList() As DsProEqtFo.sp_PoolWithdrawalListDataTable Implements IRadarStockService.GetFundWithdrawalList
+            Return Channel.GetFundWithdrawalList()
+        End Function
+
         Public Function GetFundsByFundGrp(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByFundGrp
             Return Channel.GetFundsByFundGrp(ChkCmbMng)
         End Function
@@ -486,6 +490,14 @@ Namespace RS_RadarStock
 
         Public Function GetFoEqtBatchTrn() As DsProEqtFo.FoEqtBatchTrnDataTable Implements IRadarStockService.GetFoEqtBatchTrn
             Return Channel.GetFoEqtBatchTrn()
+        End Function
+
+        Public Function GetFoEqtPositionTrn_Instruction() As DsProEqtFo.FoEqtPositionTrn_InstructionDataTable Implements IRadarStockService.GetFoEqtPositionTrn_Instruction
+            Return Channel.GetFoEqtPositionTrn_Instruction()
+        End Function
+
+        Public Function GetFoBndPositionTrn_Instruction() As DsProEqtFo.FoBndPositionTrn_InstructionDataTable Implements IRadarStockService.GetFoBndPositionTrn_Instruction
+            Return Channel.GetFoBndPositionTrn_Instruction()
         End Function
 
     End Class

@@ -6,7 +6,7 @@ Namespace RS_SDFBond
             Inherits FendarenDataTable(Of pvaaBndSecurityWithBndTypePdfRow)
 
             Public Sub New()
-                MyBase.New("pvaaBndSecurityWithBndTypePdf", "BNDTypeDesc", GetType(String), "Coupon", GetType(Decimal), "Description", GetType(String), "EffectiveMaturity", GetType(DateTime), "ExcelBasis", GetType(String), "Frequency", GetType(String), "IssueDate", GetType(DateTime), "LCD", GetType(DateTime), "NCD", GetType(DateTime), "Spread", GetType(String), "StockCurrency", GetType(String), "StockCycle", GetType(Int32), "Term", GetType(Int32))
+                MyBase.New("pvaaBndSecurityWithBndTypePdf", "BNDTypeDesc", GetType(String), "Coupon", GetType(Decimal), "Description", GetType(String), "EffectiveMaturity", GetType(DateTime), "ExcelBasis", GetType(String), "Frequency", GetType(String), "IssueDate", GetType(DateTime), "LCD", GetType(DateTime), "MaturityDate", GetType(DateTime), "NCD", GetType(DateTime), "Spread", GetType(String), "StockCurrency", GetType(String), "StockCycle", GetType(Int32), "Term", GetType(Int32))
             End Sub
 
             Public Function NewpvaaBndSecurityWithBndTypePdfRow() As pvaaBndSecurityWithBndTypePdfRow
@@ -54,6 +54,15 @@ Namespace RS_SDFBond
                 End Get
                 Set(ByVal value As Date)
                     Me("EffectiveMaturity") = value
+                End Set
+            End Property
+
+            Public Property MaturityDate As Date
+                Get
+                    Return GetValue(Of Date)("MaturityDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("MaturityDate") = value
                 End Set
             End Property
 

@@ -276,7 +276,7 @@ Namespace RS_SDFCP
             Return Channel.GetDataByCampaignCode(CampaignCode)
         End Function
 
-        Public Function GetFundCustodianTaggingbyFundProd(ByVal FundCode As String, ByVal ProductType As String) As dsSDFCP.aaAAAFundCustodianTaggingCalsavoDataTable Implements ISDFCPService.GetFundCustodianTaggingbyFundProd
+        Public Function GetFundCustodianTaggingbyFundProd(ByVal FundCode As String, ByVal ProductType As String) As dsSDFCP.aaAAAFundCustodianTaggingSdfDataTable Implements ISDFCPService.GetFundCustodianTaggingbyFundProd
             Return Channel.GetFundCustodianTaggingbyFundProd(FundCode, ProductType)
         End Function
 

@@ -6,7 +6,7 @@ Namespace RS_SDFCash
             Inherits FendarenDataTable(Of aaCshSecurityPdfRow)
 
             Public Sub New()
-                MyBase.New("aaCshSecurityPdf", "qCshType", GetType(String))
+                MyBase.New("aaCshSecurityPdf", "qCshType", GetType(String), "WithHoldingTax", GetType(Decimal), "UpfrontRate", GetType(Decimal), "ForeignBnk", GetType(Int32), "Basis", GetType(Int32))
             End Sub
 
             Public Function NewaaCshSecurityPdfRow() As aaCshSecurityPdfRow
@@ -20,6 +20,42 @@ Namespace RS_SDFCash
             Friend Sub New(ByVal builder As DataRowBuilder)
                 MyBase.New(builder)
             End Sub
+
+            Public Property Basis As Integer
+                Get
+                    Return GetValue(Of Integer)("Basis")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("Basis") = value
+                End Set
+            End Property
+
+            Public Property ForeignBnk As Integer
+                Get
+                    Return GetValue(Of Integer)("ForeignBnk")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("ForeignBnk") = value
+                End Set
+            End Property
+
+            Public Property UpfrontRate As Decimal
+                Get
+                    Return GetValue(Of Decimal)("UpfrontRate")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("UpfrontRate") = value
+                End Set
+            End Property
+
+            Public Property WithHoldingTax As Decimal
+                Get
+                    Return GetValue(Of Decimal)("WithHoldingTax")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("WithHoldingTax") = value
+                End Set
+            End Property
 
             Public Property qCshType As String
                 Get

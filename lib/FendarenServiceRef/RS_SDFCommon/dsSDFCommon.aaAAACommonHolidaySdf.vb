@@ -6,7 +6,7 @@ Namespace RS_SDFCommon
             Inherits FendarenDataTable(Of aaAAACommonHolidaySdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAACommonHolidaySdf", "ComHolidayDate", GetType(DateTime), "ComHolidayDesc", GetType(String))
+                MyBase.New("aaAAACommonHolidaySdf", "ComHolidayDate", GetType(String), "ComHolidayDesc", GetType(String))
             End Sub
 
             Public Function NewaaAAACommonHolidaySdfRow() As aaAAACommonHolidaySdfRow
@@ -21,11 +21,11 @@ Namespace RS_SDFCommon
                 MyBase.New(builder)
             End Sub
 
-            Public Property ComHolidayDate As Date
+            Public Property ComHolidayDate As String
                 Get
-                    Return GetValue(Of Date)("ComHolidayDate")
+                    Return GetValue(Of String)("ComHolidayDate")
                 End Get
-                Set(ByVal value As Date)
+                Set(ByVal value As String)
                     Me("ComHolidayDate") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_SDFCommon
             Inherits FendarenDataTable(Of aaAAACompanySdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAACompanySdf", "Address", GetType(String), "Address1", GetType(String), "Address2", GetType(String), "BizType", GetType(String), "ClassficationCode", GetType(String), "CompanyCode", GetType(String), "CompanyLogo", GetType(String), "CompanyName", GetType(String), "CountryCode", GetType(String), "Email", GetType(String), "Fax", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "LogoPath", GetType(String), "MSICCode", GetType(String), "PostCode", GetType(String), "qCityID", GetType(String), "qCompanyID", GetType(String), "qCountryID", GetType(String), "qStateID", GetType(String), "RegisterRef", GetType(String), "RegistrationNo", GetType(String), "SSTNo", GetType(String), "StateCode", GetType(String), "TaxType", GetType(String), "Tel", GetType(String), "TIN", GetType(String), "Website", GetType(String))
+                MyBase.New("aaAAACompanySdf", "Address", GetType(String), "Address1", GetType(String), "Address2", GetType(String), "BizType", GetType(String), "ClassficationCode", GetType(String), "CompanyCode", GetType(String), "CompanyLogo", GetType(Byte()), "CompanyName", GetType(String), "CountryCode", GetType(String), "Email", GetType(String), "Fax", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "LogoPath", GetType(String), "MSICCode", GetType(String), "PostCode", GetType(String), "qCityID", GetType(String), "qCompanyID", GetType(String), "qCountryID", GetType(String), "qStateID", GetType(String), "RegisterRef", GetType(String), "RegistrationNo", GetType(String), "SSTNo", GetType(String), "StateCode", GetType(String), "TaxType", GetType(String), "Tel", GetType(String), "TIN", GetType(String), "Website", GetType(String))
             End Sub
 
             Public Function NewaaAAACompanySdfRow() As aaAAACompanySdfRow
@@ -75,11 +75,11 @@ Namespace RS_SDFCommon
                 End Set
             End Property
 
-            Public Property CompanyLogo As String
+            Public Property CompanyLogo As Byte()
                 Get
-                    Return GetValue(Of String)("CompanyLogo")
+                    Return GetValue(Of Byte())("CompanyLogo")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Byte())
                     Me("CompanyLogo") = value
                 End Set
             End Property

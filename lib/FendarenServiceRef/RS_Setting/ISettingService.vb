@@ -86,7 +86,7 @@ Namespace RS_Setting
         <OperationContract()>
         Sub UpdateCycle(ByVal dt As dsClSetting._aaAAACycleSdfDataTable)
         <OperationContract()>
-        Function GetCycleDetails(ByVal qCycle As Integer) As Global.FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
+        Function GetCycleDetails(ByVal qCycle As Integer) As dsClSetting._aaAAACycleSdfDataTable
         <OperationContract()>
         Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal p7 As Integer = 0, Optional ByVal p8 As Boolean = False)
         <OperationContract()>

@@ -172,7 +172,7 @@ Namespace RS_Setting
             Channel.UpdateCycle(dt)
         End Sub
 
-        Public Function GetCycleDetails(ByVal qCycle As Integer) As Global.FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable Implements ISettingService.GetCycleDetails
+        Public Function GetCycleDetails(ByVal qCycle As Integer) As dsClSetting._aaAAACycleSdfDataTable Implements ISettingService.GetCycleDetails
             Return Channel.GetCycleDetails(qCycle)
         End Function
 

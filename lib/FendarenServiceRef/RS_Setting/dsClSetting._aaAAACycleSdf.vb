@@ -6,7 +6,7 @@ Namespace RS_Setting
             Inherits FendarenDataTable(Of _aaAAACycleSdfRow)
 
             Public Sub New()
-                MyBase.New("_aaAAACycleSdf", "qCycle", GetType(Int32), "Description", GetType(String))
+                MyBase.New("_aaAAACycleSdf", "qCycle", GetType(Int32), "Description", GetType(String), "BoBizDate", GetType(DateTime), "BoLstBizDate", GetType(DateTime), "BoLstLstBizDate", GetType(DateTime), "CurSeq", GetType(Int32), "EODLock", GetType(Boolean), "OptSeq", GetType(Int32))
                 SetPrimaryKey("qCycle")
             End Sub
 
@@ -37,6 +37,60 @@ Namespace RS_Setting
                 End Get
                 Set(ByVal value As String)
                     Me("Description") = value
+                End Set
+            End Property
+
+            Public Property BoBizDate As Date
+                Get
+                    Return GetValue(Of Date)("BoBizDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("BoBizDate") = value
+                End Set
+            End Property
+
+            Public Property BoLstBizDate As Date
+                Get
+                    Return GetValue(Of Date)("BoLstBizDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("BoLstBizDate") = value
+                End Set
+            End Property
+
+            Public Property BoLstLstBizDate As Date
+                Get
+                    Return GetValue(Of Date)("BoLstLstBizDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("BoLstLstBizDate") = value
+                End Set
+            End Property
+
+            Public Property CurSeq As Integer
+                Get
+                    Return GetValue(Of Integer)("CurSeq")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("CurSeq") = value
+                End Set
+            End Property
+
+            Public Property EODLock As Boolean
+                Get
+                    Return GetValue(Of Boolean)("EODLock")
+                End Get
+                Set(ByVal value As Boolean)
+                    Me("EODLock") = value
+                End Set
+            End Property
+
+            Public Property OptSeq As Integer
+                Get
+                    Return GetValue(Of Integer)("OptSeq")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("OptSeq") = value
                 End Set
             End Property
         End Class

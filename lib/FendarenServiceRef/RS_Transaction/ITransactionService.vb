@@ -16,7 +16,7 @@ Namespace RS_Transaction
         <OperationContract()>
         Sub DeleteUnDeclareCorpEvt(ByVal data As String)
         <OperationContract()>
-        Function EqtDeal(ByVal DeleteValue As Integer, ByVal qTrnCode As String, ByVal qEventTrxID As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal qCPCode As String, ByVal CustodianCode As String, ByVal UnitFaceValue As Double, ByVal TranPrice As Double, ByVal WSPrice As Double, ByVal WSProfit As Double, ByVal WSSettledValue As Double, ByVal SCGrossProceed As Double, ByVal SCNetProceed As Double, ByVal MarriedDeal As String, ByVal arg15 As Date, ByVal arg16 As Date, ByVal arg17 As Date, ByVal BrokerageFee As Double, ByVal ClearingFee As Double, ByVal StampDuty As Double, ByVal OtherFee As Double, ByVal VAT As Double, ByVal VATF As Double, ByVal SalesTax As Double, ByVal TransactionLevy As Double, ByVal GSTRevCharge As Double, ByVal CustodianFeeCC As Double, ByVal SettCurrency As String, ByVal ExchgRateSF As Double, ByVal Status As String, ByVal KeyValue As String, ByVal qMasterID As String) As Boolean
+        Function EqtDeal(ByVal DeleteFlag As Integer, ByVal qTrnCode As String, ByVal qEventTrxID As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal qCPCode As String, ByVal CustodianCode As String, ByVal UnitFaceValue As Double, ByVal TranPrice As Double, ByVal WSPrice As Double, ByVal WSProfit As Double, ByVal WSSettledValue As Double, ByVal SCGrossProceed As Double, ByVal SCNetProceed As Double, ByVal MarriedDeal As String, ByVal TradeDate As Date, ByVal PayDate As Date, ByVal AccDate As Date, ByVal BrokerageFee As Double, ByVal ClearingFee As Double, ByVal StampDuty As Double, ByVal OtherFee As Double, ByVal VAT As Double, ByVal VATF As Double, ByVal SalesTax As Double, ByVal TransactionLevy As Double, ByVal GSTRevCharge As Double, ByVal CustodianFeeCC As Double, ByVal SettCurrency As String, ByVal ExchgRateSF As Double, ByVal Status As String, ByRef ErrKey As String, ByVal qMasterID As String) As Boolean
         <OperationContract()>
         Sub ExecuteSBLMaturity(ByVal DtRecallDate As Date, ByVal DtSettleDate As Date, ByVal ParcelID As String, ByVal RecallQty As Double, ByVal RecallReturn As Integer)
         <OperationContract()>
@@ -98,7 +98,7 @@ Namespace RS_Transaction
         <OperationContract()>
         Sub SaveFoTradingLossTrn(ByVal SaveValue As DsProRskMo.FoAAATradingLostTrnDataTable)
         <OperationContract()>
-        Sub SaveToTmpCorpEvtTable(ByVal CoprEvt As String, ByVal EvtID As String, ByVal Stock As String, ByVal TranCode As String, ByVal ExDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal RegistrationMoney As String)
+        Sub SaveToTmpCorpEvtTable(ByVal CoprEvt As DataTable, ByVal EvtID As String, ByVal Stock As String, ByVal TranCode As String, ByVal ExDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal RegistrationMoney As String)
         <OperationContract()>
         Function SBLDeal(ByVal arg0 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal UnitFaceValue As Double, ByVal CP As String, ByVal LendingFeeRate As String, ByVal arg9 As String, ByVal SettleDate As Date) As Boolean
         <OperationContract()>

@@ -8,7 +8,7 @@ Namespace RS_UtilityService
         <OperationContract()>
         Function GetBoAAANavTwrrHstProductMarketValueChartData(ByVal qFundGrpCode As String, ByVal productType As String, ByVal fromDate As Date, ByVal toDate As Date) As DsProGenFo.pBoAAANavTwrrHstProductMarketValueChartDataDataTable
         <OperationContract()>
-        Function GetDesc(ByVal field As String, ByVal tableName As String, ByVal keyColumn As String, ByVal keyValue As Object, Optional ByVal condition As String = "") As String
+        Function GetDesc(ByVal DescColumnName As String, ByVal TableName As String, ByVal KeyColumnName As String, ByVal KeyValue As Object, Optional ByVal Criteria As String = "") As String
         <OperationContract()>
         Function GetCompanySetting(ByVal S_Name As String) As String
         <OperationContract()>
@@ -18,7 +18,7 @@ Namespace RS_UtilityService
         <OperationContract()>
         Function GetFendarenRunNoWithTrnCode(ByVal prefix As String, ByVal trnCode As String) As String
         <OperationContract()>
-        Function GetLookUpData(ByVal fieldList As String, ByVal tableName As String, Optional ByVal key As String = "", Optional ByVal criteria As String = "", Optional ByVal keyField As String = "", Optional ByVal orderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable
+        Function GetLookUpData(ByVal Data As String, ByVal Table As String, Optional ByVal Key As String = "", Optional ByVal Where As String = "", Optional ByVal KeyField As String = "", Optional ByVal OrderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable
         <OperationContract()>
         Function GetDynamicData(Optional ByVal sql As String = "") As DataTable
         <OperationContract()>
@@ -82,7 +82,7 @@ Namespace RS_UtilityService
         <OperationContract()>
         Function CustomRound(ByVal amount As Decimal, ByVal decimalPoint As Integer, ByVal roundOption As Integer) As Decimal
         <OperationContract()>
-        Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal fxSource As Integer = 0) As Decimal
+        Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, Optional ByVal qFundCode As String = "", Optional ByVal qStockCode As String = "", Optional ByVal fxSource As Integer = 0) As Decimal
         <OperationContract()>
         Function GetAmountByCcyPairExchg(ByVal currencyPair As String, ByVal baseCurrency As String, ByVal amount As Decimal, ByVal rate As Decimal) As Decimal
         <OperationContract()>
@@ -96,7 +96,7 @@ Namespace RS_UtilityService
         <OperationContract()>
         Function GetTranInvType(ByVal qFundCode As String, ByVal qStockCode As String, ByVal productType As String, ByVal tradeDate As Date, ByVal trnCode As String, ByVal isBuy As Boolean) As String
         <OperationContract()>
-        Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal securityType As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As String = "") As Boolean
+        Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Integer = 0, Optional ByVal p18 As Integer = 0) As Boolean
         <OperationContract(Name:="DownloadFile")>
         Function DownloadFileBytes(ByVal folder As String, ByVal fileName As String) As Byte()
         <OperationContract(Name:="UploadFile")>

@@ -16,8 +16,8 @@ Namespace RS_UtilityService
             Return Channel.GetBoAAANavTwrrHstProductMarketValueChartData(qFundGrpCode, productType, fromDate, toDate)
         End Function
 
-        Public Function GetDesc(ByVal field As String, ByVal tableName As String, ByVal keyColumn As String, ByVal keyValue As Object, Optional ByVal condition As String = "") As String Implements IUtilityService.GetDesc
-            Return Channel.GetDesc(field, tableName, keyColumn, keyValue, condition)
+        Public Function GetDesc(ByVal DescColumnName As String, ByVal TableName As String, ByVal KeyColumnName As String, ByVal KeyValue As Object, Optional ByVal Criteria As String = "") As String Implements IUtilityService.GetDesc
+            Return Channel.GetDesc(DescColumnName, TableName, KeyColumnName, KeyValue, Criteria)
         End Function
 
         Public Function GetCompanySetting(ByVal S_Name As String) As String Implements IUtilityService.GetCompanySetting
@@ -36,8 +36,8 @@ Namespace RS_UtilityService
             Return Channel.GetFendarenRunNoWithTrnCode(prefix, trnCode)
         End Function
 
-        Public Function GetLookUpData(ByVal fieldList As String, ByVal tableName As String, Optional ByVal key As String = "", Optional ByVal criteria As String = "", Optional ByVal keyField As String = "", Optional ByVal orderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable Implements IUtilityService.GetLookUpData
-            Return Channel.GetLookUpData(fieldList, tableName, key, criteria, keyField, orderBy)
+        Public Function GetLookUpData(ByVal Data As String, ByVal Table As String, Optional ByVal Key As String = "", Optional ByVal Where As String = "", Optional ByVal KeyField As String = "", Optional ByVal OrderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable Implements IUtilityService.GetLookUpData
+            Return Channel.GetLookUpData(Data, Table, Key, Where, KeyField, OrderBy)
         End Function
 
         Public Function GetDynamicData(Optional ByVal sql As String = "") As DataTable Implements IUtilityService.GetDynamicData
@@ -164,7 +164,7 @@ Namespace RS_UtilityService
             Return Channel.CustomRound(amount, decimalPoint, roundOption)
         End Function
 
-        Public Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal fxSource As Integer = 0) As Decimal Implements IUtilityService.GetExchangeRate
+        Public Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, Optional ByVal qFundCode As String = "", Optional ByVal qStockCode As String = "", Optional ByVal fxSource As Integer = 0) As Decimal Implements IUtilityService.GetExchangeRate
             Return Channel.GetExchangeRate(rateDate, fromCurrency, toCurrency, unit, rateType, decimalPoint, qFundCode, qStockCode, fxSource)
         End Function
 
@@ -192,8 +192,8 @@ Namespace RS_UtilityService
             Return Channel.GetTranInvType(qFundCode, qStockCode, productType, tradeDate, trnCode, isBuy)
         End Function
 
-        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal securityType As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As String = "") As Boolean Implements IUtilityService.AutoCreateSecurity
-            Return Channel.AutoCreateSecurity(qStockCode, stockName, description, productType, assetClass, qCPCode, securityType, p8, p9, p10, p11, p12, p13, p14, p15)
+        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Integer = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
+            Return Channel.AutoCreateSecurity(qStockCode, stockName, description, productType, assetClass, qCPCode, currencyCode, p8, p9, p10, p11, p12, p13, p14, p15, p16, p17, p18)
         End Function
 
         Public Function DownloadFileBytes(ByVal folder As String, ByVal fileName As String) As Byte() Implements IUtilityService.DownloadFileBytes

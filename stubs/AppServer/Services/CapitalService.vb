@@ -21,6 +21,7 @@ Namespace Services
         End Function
 
         Public Sub CYDATRAWithdrawalBatchConfirmation(ByVal Capital As DataTable, ByVal bid As String) Implements ICapitalService.CYDATRAWithdrawalBatchConfirmation
+            Save(Capital)
         End Sub
 
         Public Function DeleteCYDATRAWithdrawal(ByVal qTempTrnID As Integer) As Boolean Implements ICapitalService.DeleteCYDATRAWithdrawal
@@ -48,6 +49,7 @@ Namespace Services
         End Function
 
         Public Sub UpdateReportDate(ByVal Capital As DataTable) Implements ICapitalService.UpdateReportDate
+            Save(Capital)
         End Sub
 
         Public Function UploadCYDATRAWithdrawal(ByVal Capital As DataTable, ByRef Count As Integer) As Boolean Implements ICapitalService.UploadCYDATRAWithdrawal
@@ -61,9 +63,11 @@ Namespace Services
         End Sub
 
         Public Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) Implements ICapitalService.WithdrawalApproveReject
+            Save(Capital)
         End Sub
 
         Public Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) As Boolean Implements ICapitalService.WithdrawalRequestApproveReject
+            Save(Capital)
             Return True
         End Function
 

@@ -61,8 +61,8 @@ Namespace Services
         Public Sub AuditLogManual(ByVal insert As String, ByVal p2 As String, ByVal p3 As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String) Implements ICommonService.AuditLogManual
         End Sub
 
-        Public Function ExecuteSP(ByVal sp_QueryResultSetPaging As String, ByVal page As String, Optional ByVal strSPName As String = "", Optional ByVal strFields As String = "", Optional ByVal strWhere As String = "") As String Implements ICommonService.ExecuteSP
-            Return ""
+        Public Function ExecuteSP(ByVal spName As String, ByVal paramList As String()) As DataSet Implements ICommonService.ExecuteSP
+            Return New DataSet
         End Function
 
         Public Sub ImportXenosCycle1() Implements ICommonService.ImportXenosCycle1

@@ -6,20 +6,21 @@ Namespace Services
     Partial Public Class OmgeoService
         Implements IOmgeoService
 
-        Public Function GetBlockReferences(ByVal ToArray As String, ByVal trdTyp As String, ByVal MachineName As String, ByVal IsTradeBlocked As Boolean, ByVal tradeType As String) As Boolean Implements IOmgeoService.GetBlockReferences
-            Return False
+        Public Function GetBlockReferences(ByVal blockReferences As String(), ByVal tradeType As String, ByVal machineName As String, ByRef isTradeBlocked As Boolean, ByVal productType As String) As Boolean Implements IOmgeoService.GetBlockReferences
+            isTradeBlocked = False
+            Return True
         End Function
 
-        Public Function GetBondTrades(ByVal MF As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IOmgeoService.GetBondTrades
-            Return Rows(New dsProBndFo.FoBndPositionTrnDataTable)
+        Public Function GetBondTrades(ByVal OmgeoFlag As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IOmgeoService.GetBondTrades
+            Return Rows(New dsProBndFo.FoBndPositionTrnDataTable, "OmgeoFlag", If(OmgeoFlag = "All", Nothing, OmgeoFlag))
         End Function
 
-        Public Function GetEquityTrades(ByVal MF As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IOmgeoService.GetEquityTrades
-            Return Rows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+        Public Function GetEquityTrades(ByVal OmgeoFlag As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IOmgeoService.GetEquityTrades
+            Return Rows(New DsProEqtFo.FoEqtPositionTrnDataTable, "OmgeoFlag", If(OmgeoFlag = "All", Nothing, OmgeoFlag))
         End Function
 
         Public Function IsSystemReady() As Boolean Implements IOmgeoService.IsSystemReady
-            Return False
+            Return True
         End Function
 
     End Class

@@ -170,6 +170,10 @@ Namespace Services
             Return ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable, "qInstructionID", KeyOrAll(qInstructionID))
         End Function
 
+        Public Function GetFoAAAInstructionTrnByStatus() As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrnByStatus
+            Return ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable)
+        End Function
+
         Public Function GetFoAAAInstructionTrnByMultipleID(ByVal RepID As String) As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrnByMultipleID
             Return ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable)
         End Function
@@ -245,7 +249,7 @@ Namespace Services
         End Sub
 
         Public Function GetPriceChangeLimitByCorpEvtType(ByVal value As String) As DsProGenBo.pGetLimitPercentageDataTable Implements IRadarPortFolioService.GetPriceChangeLimitByCorpEvtType
-            Return ListRows(New DsProGenBo.pGetLimitPercentageDataTable)
+            Return ListRows(New DsProGenBo.pGetLimitPercentageDataTable, "ABFCorpEvent", value)
         End Function
 
         Public Function GetSettByAccDate(ByVal dateValue As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ProductType As String) As DsProGenBo.pBoAAASettTranDataTable Implements IRadarPortFolioService.GetSettByAccDate
@@ -426,7 +430,7 @@ Namespace Services
         End Function
 
         Public Function UpdateIRBMNo(ByVal res As String) As String Implements IRadarPortFolioService.UpdateIRBMNo
-            Return ""
+            Return "Success"
         End Function
 
         Public Sub UpdateMstFromSPPIHst(ByVal DtDate As Date) Implements IRadarPortFolioService.UpdateMstFromSPPIHst
@@ -446,11 +450,12 @@ Namespace Services
         Public Sub UpdateSettlementTrnBySettleIDForCshMaturity(ByVal SettleID As String, ByVal AdjNewProcess As Double) Implements IRadarPortFolioService.UpdateSettlementTrnBySettleIDForCshMaturity
         End Sub
 
-        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String, ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
+        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
             Return True
         End Function
 
         Public Function UpdateSettleTranByDate(ByVal DT As DsProGenBo.BoAAASettlementTrnDataTable) As Boolean Implements IRadarPortFolioService.UpdateSettleTranByDate
+            Save(DT)
             Return True
         End Function
 

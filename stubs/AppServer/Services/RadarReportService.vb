@@ -6,6 +6,10 @@ Namespace Services
     Partial Public Class RadarReportService
         Implements IRadarReportService
 
+        Public Function GetConnectionInfo() As String() Implements IRadarReportService.GetConnectionInfo
+            Return New String() {"Data Source=localhost", "Initial Catalog=Fendaren", "User ID=report", "Password="}
+        End Function
+
         Public Function GetProcSetting(ByVal cmbProcName As String) As dsClReportWizard.aaAAARptUserRptProcSettingDataTable Implements IRadarReportService.GetProcSetting
             Return Rows(New dsClReportWizard.aaAAARptUserRptProcSettingDataTable)
         End Function
@@ -28,10 +32,6 @@ Namespace Services
 
         Public Sub CollateParamUpdateInsert(ByVal iTaskID As Integer, ByVal txtTaskName As String, ByVal sStandardParam As String, ByVal sType As String, ByVal sSubSearch As String, ByVal sDefValue As String, ByVal sCaption As String, ByVal cmbMailGroup As String, ByVal u_id As String, ByVal TabPage As String, ByVal sParam As String, ByVal i As Integer, ByVal Add As String, ByVal j As Integer, ByVal sOriTaskName As String) Implements IRadarReportService.CollateParamUpdateInsert
         End Sub
-
-        Public Function GetConnectionInfo() As String Implements IRadarReportService.GetConnectionInfo
-            Return ""
-        End Function
 
         Public Function GetReportTemplateByName(ByVal v_sRptName As String) As dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable Implements IRadarReportService.GetReportTemplateByName
             Return Rows(New dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable)
@@ -75,12 +75,12 @@ Namespace Services
             Return Rows(New dsClReportWizard._ReportWizardTreeDataTable)
         End Function
 
-        Public Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As String Implements IRadarReportService.StartExportSupportJob
-            Return ""
+        Public Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As ExportSupportJobStatus Implements IRadarReportService.StartExportSupportJob
+            Return New ExportSupportJobStatus With {.JobId = Guid.NewGuid().ToString("N"), .Status = "QUEUED"}
         End Function
 
-        Public Function GetExportSupportJobStatus(ByVal sJobId As String) As String Implements IRadarReportService.GetExportSupportJobStatus
-            Return ""
+        Public Function GetExportSupportJobStatus(ByVal sJobId As String) As ExportSupportJobStatus Implements IRadarReportService.GetExportSupportJobStatus
+            Return New ExportSupportJobStatus With {.JobId = sJobId, .Status = "FAILED", .ErrorMessage = "The support export is not produced by the server stand-in."}
         End Function
 
         Public Sub CleanupExportSupportJobFile(ByVal jobId As String, ByVal g_CurrentCompanyID As String) Implements IRadarReportService.CleanupExportSupportJobFile
@@ -102,8 +102,8 @@ Namespace Services
             Save(dtGroup)
         End Sub
 
-        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As DataTable Implements IRadarReportService.GetRptDataDependencyList
-            Return New DataTable("GetRptDataDependencyList")
+        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable Implements IRadarReportService.GetRptDataDependencyList
+            Return Rows(New dsSDFGeneral.aaAAARptDataDependencyListDataTable, "qRptName", Replace, "sp_Name", p2)
         End Function
 
         Public Sub UpdateRptType(ByVal cmbRptType As String, ByVal txtRptTypeDesc As String, ByVal TableName As String) Implements IRadarReportService.UpdateRptType

@@ -10,11 +10,11 @@ Namespace Services
         End Sub
 
         Public Function CheckExistStrategyOrder() As Boolean Implements IRadarStockService.CheckExistStrategyOrder
-            Return True
+            Return False
         End Function
 
         Public Function CheckExistWithdrawalOrder(ByVal FundCode As String) As Boolean Implements IRadarStockService.CheckExistWithdrawalOrder
-            Return True
+            Return False
         End Function
 
         Public Function CheckPendingPoolAllocationCount() As Integer Implements IRadarStockService.CheckPendingPoolAllocationCount
@@ -112,7 +112,7 @@ Namespace Services
         End Function
 
         Public Function GetCurrentHolding(ByVal FundCode As String, ByVal StockCode As String) As Double Implements IRadarStockService.GetCurrentHolding
-            Return 0
+            Return SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", FundCode, "qStockCode", StockCode)
         End Function
 
         Public Function GetCurrentPurchaseLevel(ByVal DtTradeDate As Date) As Double Implements IRadarStockService.GetCurrentPurchaseLevel
@@ -271,6 +271,10 @@ Namespace Services
             Return 0
         End Function
 
+        Public Function GetFundWithdrawalList() As DsProEqtFo.sp_PoolWithdrawalListDataTable Implements IRadarStockService.GetFundWithdrawalList
+            Return ListRows(New DsProEqtFo.sp_PoolWithdrawalListDataTable)
+        End Function
+
         Public Function GetFundsByFundGrp(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByFundGrp
             Return Listing("aaAAAFundSdf")
         End Function
@@ -364,7 +368,7 @@ Namespace Services
         End Function
 
         Public Function GetPoolRTCCurrentHolding(ByVal qFundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetPoolRTCCurrentHolding
-            Return 0
+            Return SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", qFundCode, "qStockCode", Sec)
         End Function
 
         Public Function GetPoolRTCFundView(ByVal FundCode As String) As DsProEqtFo.PoolRTCFundViewDataTable Implements IRadarStockService.GetPoolRTCFundView
@@ -442,6 +446,7 @@ Namespace Services
         End Sub
 
         Public Sub UpdateFoEqtBatchTran(ByVal FoEqtBatchTrnDetails As DsProEqtFo.FoEqtBatchTrnDataTable) Implements IRadarStockService.UpdateFoEqtBatchTran
+            Save(FoEqtBatchTrnDetails)
         End Sub
 
         Public Function UpdateFoEqtPositionTrn(ByVal OrderData As DsProEqtFo.FoEqtPositionTrnDataTable) As Boolean Implements IRadarStockService.UpdateFoEqtPositionTrn
@@ -471,6 +476,14 @@ Namespace Services
 
         Public Function GetFoEqtBatchTrn() As DsProEqtFo.FoEqtBatchTrnDataTable Implements IRadarStockService.GetFoEqtBatchTrn
             Return ListRows(New DsProEqtFo.FoEqtBatchTrnDataTable)
+        End Function
+
+        Public Function GetFoEqtPositionTrn_Instruction() As DsProEqtFo.FoEqtPositionTrn_InstructionDataTable Implements IRadarStockService.GetFoEqtPositionTrn_Instruction
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrn_InstructionDataTable)
+        End Function
+
+        Public Function GetFoBndPositionTrn_Instruction() As DsProEqtFo.FoBndPositionTrn_InstructionDataTable Implements IRadarStockService.GetFoBndPositionTrn_Instruction
+            Return ListRows(New DsProEqtFo.FoBndPositionTrn_InstructionDataTable)
         End Function
 
     End Class

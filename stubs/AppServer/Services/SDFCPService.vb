@@ -243,7 +243,7 @@ Namespace Services
         End Function
 
         Public Function GetCounterPartyByType(ByVal Broker As Integer) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByType
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "qCPCode", Broker)
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "qCPType", Broker)
         End Function
 
         Public Function GetCounterPartyforLookUp(ByVal CPCode As String, ByVal Top As String) As dsSDFCP.paaAAACounterPartySdfLookUpDataTable Implements ISDFCPService.GetCounterPartyforLookUp
@@ -270,8 +270,8 @@ Namespace Services
             Return Filtered(New DsProAgyBo._AgentCampaignSdfDataTable, "qCampaignCode", CampaignCode)
         End Function
 
-        Public Function GetFundCustodianTaggingbyFundProd(ByVal FundCode As String, ByVal ProductType As String) As dsSDFCP.aaAAAFundCustodianTaggingCalsavoDataTable Implements ISDFCPService.GetFundCustodianTaggingbyFundProd
-            Return Filtered(New dsSDFCP.aaAAAFundCustodianTaggingCalsavoDataTable, "qFundCode", FundCode, "qProductType", ProductType)
+        Public Function GetFundCustodianTaggingbyFundProd(ByVal FundCode As String, ByVal ProductType As String) As dsSDFCP.aaAAAFundCustodianTaggingSdfDataTable Implements ISDFCPService.GetFundCustodianTaggingbyFundProd
+            Return Filtered(New dsSDFCP.aaAAAFundCustodianTaggingSdfDataTable, "qFundCode", FundCode, "qProductType", ProductType)
         End Function
 
         Public Function GetIssuerByIssuerCode(ByVal IssuerCode As String) As dsSDFCP.aaAAAIssuerSdfDataTable Implements ISDFCPService.GetIssuerByIssuerCode

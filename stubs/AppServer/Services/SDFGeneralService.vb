@@ -134,7 +134,7 @@ Namespace Services
         End Sub
 
         Public Sub UpdateaaAAAPriceChangeLimitSdf(ByVal LimitType As String, ByVal ABFCorpEvent As String, ByVal LimitPercentage As Double) Implements ISDFGeneralService.UpdateaaAAAPriceChangeLimitSdf
-            Upsert("aaAAAPriceChangeLimitSdf", 1, "LimitType", LimitType, "ABFCorpEvent", ABFCorpEvent, "LimitPercentage", LimitPercentage)
+            Upsert("pGetLimitPercentage", 2, "LimitType", LimitType, "ABFCorpEvent", ABFCorpEvent, "LimitPercentage", LimitPercentage)
         End Sub
 
         Public Sub UpdateFoAAAQuotationTrn(ByVal dt As dsSDFGeneral.FoAAAQuotationTrnDataTable) Implements ISDFGeneralService.UpdateFoAAAQuotationTrn

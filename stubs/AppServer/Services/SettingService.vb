@@ -55,7 +55,7 @@ Namespace Services
         End Sub
 
         Public Function Get_User_AuthenticationLogByU_ID_Event_Type(ByVal U_ID As String, ByVal Event_Type As String) As dsClSecurity._UserAuthenticationLogDataTable Implements ISettingService.Get_User_AuthenticationLogByU_ID_Event_Type
-            Return Rows(New dsClSecurity._UserAuthenticationLogDataTable, "U_ID", U_ID, "Event_Type", Event_Type)
+            Return RowsSorted(New dsClSecurity._UserAuthenticationLogDataTable, "Event_Time DESC", "U_ID", U_ID, "Event_Type", Event_Type)
         End Function
 
         Public Function Get_User_AUthenticationLogByU_ID_DateRange(ByVal U_ID As String, ByVal fromDate As Date, ByVal toDate As Date) As dsClSecurity._UserAuthenticationLogDataTable Implements ISettingService.Get_User_AUthenticationLogByU_ID_DateRange
@@ -166,8 +166,8 @@ Namespace Services
             Save(dt)
         End Sub
 
-        Public Function GetCycleDetails(ByVal qCycle As Integer) As Global.FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable Implements ISettingService.GetCycleDetails
-            Return LookUp(New Global.FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable, "qCycle|Description|BizDate|LstBizDate|LstLstBizDate|Sequence|EODLock", "_aaAAACycleSdf", qCycle.ToString(), "", "", "")
+        Public Function GetCycleDetails(ByVal qCycle As Integer) As dsClSetting._aaAAACycleSdfDataTable Implements ISettingService.GetCycleDetails
+            Return Rows(New dsClSetting._aaAAACycleSdfDataTable, "qCycle", qCycle)
         End Function
 
         Public Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal p7 As Integer = 0, Optional ByVal p8 As Boolean = False) Implements ISettingService.UpdateCycleSequence

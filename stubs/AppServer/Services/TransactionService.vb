@@ -24,7 +24,10 @@ Namespace Services
         Public Sub DeleteUnDeclareCorpEvt(ByVal data As String) Implements ITransactionService.DeleteUnDeclareCorpEvt
         End Sub
 
-        Public Function EqtDeal(ByVal DeleteValue As Integer, ByVal qTrnCode As String, ByVal qEventTrxID As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal qCPCode As String, ByVal CustodianCode As String, ByVal UnitFaceValue As Double, ByVal TranPrice As Double, ByVal WSPrice As Double, ByVal WSProfit As Double, ByVal WSSettledValue As Double, ByVal SCGrossProceed As Double, ByVal SCNetProceed As Double, ByVal MarriedDeal As String, ByVal arg15 As Date, ByVal arg16 As Date, ByVal arg17 As Date, ByVal BrokerageFee As Double, ByVal ClearingFee As Double, ByVal StampDuty As Double, ByVal OtherFee As Double, ByVal VAT As Double, ByVal VATF As Double, ByVal SalesTax As Double, ByVal TransactionLevy As Double, ByVal GSTRevCharge As Double, ByVal CustodianFeeCC As Double, ByVal SettCurrency As String, ByVal ExchgRateSF As Double, ByVal Status As String, ByVal KeyValue As String, ByVal qMasterID As String) As Boolean Implements ITransactionService.EqtDeal
+        Public Function EqtDeal(ByVal DeleteFlag As Integer, ByVal qTrnCode As String, ByVal qEventTrxID As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal qCPCode As String, ByVal CustodianCode As String, ByVal UnitFaceValue As Double, ByVal TranPrice As Double, ByVal WSPrice As Double, ByVal WSProfit As Double, ByVal WSSettledValue As Double, ByVal SCGrossProceed As Double, ByVal SCNetProceed As Double, ByVal MarriedDeal As String, ByVal TradeDate As Date, ByVal PayDate As Date, ByVal AccDate As Date, ByVal BrokerageFee As Double, ByVal ClearingFee As Double, ByVal StampDuty As Double, ByVal OtherFee As Double, ByVal VAT As Double, ByVal VATF As Double, ByVal SalesTax As Double, ByVal TransactionLevy As Double, ByVal GSTRevCharge As Double, ByVal CustodianFeeCC As Double, ByVal SettCurrency As String, ByVal ExchgRateSF As Double, ByVal Status As String, ByRef ErrKey As String, ByVal qMasterID As String) As Boolean Implements ITransactionService.EqtDeal
+            ErrKey = ""
+            If DeleteFlag <> 0 Then Return Delete("BoAAAPositionTrn", "qEventTrxID", qEventTrxID) > 0
+            Insert("BoAAAPositionTrn", "qEventTrxID", If(qEventTrxID <> "", qEventTrxID, NextNo("TRX")), "qTrnCode", qTrnCode, "qFundCode", qFundCode, "qStockCode", qStockCode, "qCPCode", qCPCode, "CustodianCode", CustodianCode, "UnitFaceValue", UnitFaceValue, "TranPrice", TranPrice, "WSPrice", WSPrice, "WSProfit", WSProfit, "WSSettledValue", WSSettledValue, "SCGrossProceed", SCGrossProceed, "SCNetProceed", SCNetProceed, "MarriedDeal", MarriedDeal, "TradeDate", TradeDate, "PayDate", PayDate, "AccDate", AccDate, "BrokerageFee", BrokerageFee, "ClearingFee", ClearingFee, "StampDuty", StampDuty, "OtherFee", OtherFee, "VAT", VAT, "VATF", VATF, "SalesTax", SalesTax, "TransactionLevy", TransactionLevy, "GSTRevCharge", GSTRevCharge, "CustodianFeeCC", CustodianFeeCC, "SettCurrency", SettCurrency, "ExchgRateSF", ExchgRateSF, "qMasterID", qMasterID)
             Return True
         End Function
 
@@ -167,11 +170,11 @@ Namespace Services
         End Function
 
         Public Function IncomeAdjSplitTran(ByVal TrnID As String, ByVal l_dSCGrossProceed As Double, ByVal l_dSCNetProceed As Double, ByVal l_dSCTaxGrossProceed As Double, ByVal l_dSCTaxExempGrossProceed As Double, ByVal l_dSCOtherCharges As Double, ByVal l_dSCTaxAmount As Double, ByVal l_dSCIncPur As Double, ByVal l_dFCNetProceed As Double, ByVal l_dFCTaxGrossProceed As Double, ByVal l_dFCTaxExempGrossProceed As Double, ByVal l_dFCOtherCharges As Double, ByVal l_dFCTaxAmount As Double, ByVal l_dFCIncPur As Double, ByVal l_dCummFV As Double, ByVal l_dTBuyCapital As Double, ByVal l_dBCummCost As Double, ByVal Remarks As String, ByVal AccDate As Boolean, ByVal l_dtCycleDate As Date, ByVal RevDate As Date) As String Implements ITransactionService.IncomeAdjSplitTran
-            Return ""
+            Return NextNo("TRX") & "," & NextNo("TRX")
         End Function
 
         Public Function IncomeAdjUpdateTran(ByVal TrnID As String, ByVal l_dSCGrossProceed As Double, ByVal l_dSCNetProceed As Double, ByVal l_dSCTaxGrossProceed As Double, ByVal l_dSCTaxExempGrossProceed As Double, ByVal l_dSCOtherCharges As Double, ByVal l_dSCTaxAmount As Double, ByVal l_dSCIncPur As Double, ByVal l_dFCNetProceed As Double, ByVal l_dFCTaxGrossProceed As Double, ByVal l_dFCTaxExempGrossProceed As Double, ByVal l_dFCOtherCharges As Double, ByVal l_dFCTaxAmount As Double, ByVal l_dFCIncPur As Double, ByVal l_dCummFV As Double, ByVal l_dTBuyCapital As Double, ByVal l_dBCummCost As Double, ByVal Remarks As String, ByVal AccDate As Boolean, ByVal l_dtCycleDate As Date, ByVal RevDate As Date) As String Implements ITransactionService.IncomeAdjUpdateTran
-            Return ""
+            Return NextNo("TRX")
         End Function
 
         Public Function PropDeal(ByVal FundCode As String, ByVal StockCode As String, ByVal ParcelCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal arg5 As Boolean, ByVal RentPerSF As Integer, ByVal GrossRent As Integer, ByVal StartDate As Date, ByVal RentPeriod As Integer, ByVal RentFreePeriod As Integer, ByVal RentDeposit As Integer, ByVal RentDepositType As String, ByVal OtherDeposit As Integer, ByVal Tenant As String, ByRef ErrMsg As String, ByVal TradeDate2 As Date, ByVal CP As String, ByVal ExchangeRate As String, ByVal Commission As String, ByVal OtherExpenses As String, ByVal StampDuty As String, ByVal SettleDate As Date, ByVal textValue As String, ByVal Remark As String, Optional ByVal Taxes As String = "") As Boolean Implements ITransactionService.PropDeal
@@ -186,7 +189,7 @@ Namespace Services
             Save(SaveValue)
         End Sub
 
-        Public Sub SaveToTmpCorpEvtTable(ByVal CoprEvt As String, ByVal EvtID As String, ByVal Stock As String, ByVal TranCode As String, ByVal ExDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal RegistrationMoney As String) Implements ITransactionService.SaveToTmpCorpEvtTable
+        Public Sub SaveToTmpCorpEvtTable(ByVal CoprEvt As DataTable, ByVal EvtID As String, ByVal Stock As String, ByVal TranCode As String, ByVal ExDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal RegistrationMoney As String) Implements ITransactionService.SaveToTmpCorpEvtTable
         End Sub
 
         Public Function SBLDeal(ByVal arg0 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal UnitFaceValue As Double, ByVal CP As String, ByVal LendingFeeRate As String, ByVal arg9 As String, ByVal SettleDate As Date) As Boolean Implements ITransactionService.SBLDeal
@@ -203,8 +206,14 @@ Namespace Services
         End Sub
 
         Public Function UpdateEqtCorpEvt(ByVal dsTrn As DsProEqtBo.BoEqtEvtDeclareTrnDataTable, ByVal NewValue As Boolean) As String Implements ITransactionService.UpdateEqtCorpEvt
+            Dim evtID As String = ""
+            For Each row As DataRow In dsTrn.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
+                If IsDBNull(row("qEvtDeclareID")) OrElse CStr(row("qEvtDeclareID")) = "" Then row("qEvtDeclareID") = NextNo("EVD")
+                evtID = CStr(row("qEvtDeclareID"))
+            Next
             Save(dsTrn)
-            Return ""
+            Return evtID
         End Function
 
         Public Sub UpdateEqtTransaction(ByVal Empty As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String) Implements ITransactionService.UpdateEqtTransaction
@@ -232,6 +241,7 @@ Namespace Services
         End Sub
 
         Public Function UpdateTransactionBatchID(ByVal DTTrn As DataTable, ByVal BatchID As String, ByRef ErrMsg As String) As Boolean Implements ITransactionService.UpdateTransactionBatchID
+            Save(DTTrn)
             ErrMsg = ""
             Return True
         End Function

@@ -10,8 +10,9 @@ Namespace Services
             Return Rows(New DsProGenFo.pBoAAANavTwrrHstProductMarketValueChartDataDataTable, "qFundGrpCode", qFundGrpCode)
         End Function
 
-        Public Function GetDesc(ByVal field As String, ByVal tableName As String, ByVal keyColumn As String, ByVal keyValue As Object, Optional ByVal condition As String = "") As String Implements IUtilityService.GetDesc
-            Return Desc(field, tableName, keyColumn, keyValue, condition)
+        Public Function GetDesc(ByVal DescColumnName As String, ByVal TableName As String, ByVal KeyColumnName As String, ByVal KeyValue As Object, Optional ByVal Criteria As String = "") As String Implements IUtilityService.GetDesc
+            ' "0" when no row has the key, as the callers test it.
+            Return If(Find(DescColumnName, TableName, KeyColumnName, KeyValue, Criteria), "0")
         End Function
 
         Public Function GetCompanySetting(ByVal S_Name As String) As String Implements IUtilityService.GetCompanySetting
@@ -30,8 +31,8 @@ Namespace Services
             Return NextNo(prefix & trnCode)
         End Function
 
-        Public Function GetLookUpData(ByVal fieldList As String, ByVal tableName As String, Optional ByVal key As String = "", Optional ByVal criteria As String = "", Optional ByVal keyField As String = "", Optional ByVal orderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable Implements IUtilityService.GetLookUpData
-            Return LookUp(New dsSDFGeneral.GeneralLookUpDataTable, fieldList, tableName, key, criteria, keyField, orderBy)
+        Public Function GetLookUpData(ByVal Data As String, ByVal Table As String, Optional ByVal Key As String = "", Optional ByVal Where As String = "", Optional ByVal KeyField As String = "", Optional ByVal OrderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable Implements IUtilityService.GetLookUpData
+            Return Store.LookUp(New dsSDFGeneral.GeneralLookUpDataTable, Data, Table, Key, Where, KeyField, OrderBy)
         End Function
 
         Public Function GetDynamicData(Optional ByVal sql As String = "") As DataTable Implements IUtilityService.GetDynamicData
@@ -86,43 +87,43 @@ Namespace Services
         End Function
 
         Public Function GetFundCurrency(ByVal qFundCode As String) As String Implements IUtilityService.GetFundCurrency
-            Return Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", qFundCode)
+            Return If(Find("FundCurrency", "aaAAAFundSdf", "qFundCode", qFundCode), "")
         End Function
 
         Public Function GetBaseFundCurrency(ByVal qFundCode As String) As String Implements IUtilityService.GetBaseFundCurrency
-            Return Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", qFundCode)
+            Return If(Find("FundCurrency", "aaAAAFundSdf", "qFundCode", qFundCode), "")
         End Function
 
         Public Function GetStockCurrency(ByVal qStockCode As String) As String Implements IUtilityService.GetStockCurrency
-            Return Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", qStockCode)
+            Return If(Find("StockCurrency", "aaAAASecuritySdf", "qStockCode", qStockCode), "")
         End Function
 
         Public Function GetStockName(ByVal qStockCode As String) As String Implements IUtilityService.GetStockName
-            Return Desc("StockName", "aaAAASecuritySdf", "qStockCode", qStockCode)
+            Return If(Find("StockName", "aaAAASecuritySdf", "qStockCode", qStockCode), "")
         End Function
 
         Public Function GetFundType(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundType
-            Return CInt(Val(Desc("FundType", "aaAAAFundSdf", "qFundCode", qFundCode)))
+            Return CInt(Val(If(Find("FundType", "aaAAAFundSdf", "qFundCode", qFundCode), "")))
         End Function
 
         Public Function GetFundFXSource(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundFXSource
-            Return CInt(Val(Desc("FXSource", "aaAAAFundSdf", "qFundCode", qFundCode)))
+            Return CInt(Val(If(Find("FXSource", "aaAAAFundSdf", "qFundCode", qFundCode), "")))
         End Function
 
         Public Function GetFundCshAccruedValuation(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundCshAccruedValuation
-            Return CInt(Val(Desc("CshAccruedValuation", "aaAAAFundSdf", "qFundCode", qFundCode)))
+            Return CInt(Val(If(Find("CshAccruedValuation", "aaAAAFundSdf", "qFundCode", qFundCode), "")))
         End Function
 
         Public Function GetExpFlagByFund(ByVal qFundCode As String) As Boolean Implements IUtilityService.GetExpFlagByFund
-            Return Desc("ExpFlag", "aaAAAFundSdf", "qFundCode", qFundCode).Equals("true", StringComparison.OrdinalIgnoreCase)
+            Return If(Find("ExpFlag", "aaAAAFundSdf", "qFundCode", qFundCode), "").Equals("true", StringComparison.OrdinalIgnoreCase)
         End Function
 
         Public Function GetGSTExpFlagByFund(ByVal qFundCode As String) As Boolean Implements IUtilityService.GetGSTExpFlagByFund
-            Return Desc("GSTExpFlag", "aaAAAFundSdf", "qFundCode", qFundCode).Equals("true", StringComparison.OrdinalIgnoreCase)
+            Return If(Find("GSTExpFlag", "aaAAAFundSdf", "qFundCode", qFundCode), "").Equals("true", StringComparison.OrdinalIgnoreCase)
         End Function
 
         Public Function CheckExtFundMng(ByVal qFundCode As String) As Boolean Implements IUtilityService.CheckExtFundMng
-            Return Desc("ExtFundMng", "aaAAAFundSdf", "qFundCode", qFundCode).Equals("true", StringComparison.OrdinalIgnoreCase)
+            Return If(Find("ExtFundMng", "aaAAAFundSdf", "qFundCode", qFundCode), "").Equals("true", StringComparison.OrdinalIgnoreCase)
         End Function
 
         Public Function GetCloseCycle(ByVal qFundCode As String, ByVal qStockCode As String) As Integer Implements IUtilityService.GetCloseCycle
@@ -142,11 +143,11 @@ Namespace Services
         End Function
 
         Public Function GetNoOfSettleDays(ByVal qExchgCode As String, ByVal qStockCode As String) As Integer Implements IUtilityService.GetNoOfSettleDays
-            Return CInt(Val(Desc("SettlementLeg", "aaAAAExchangeSdf", "qExchgCode", qExchgCode)))
+            Return CInt(Val(If(Find("SettlementLeg", "aaAAAExchangeSdf", "qExchgCode", qExchgCode), "")))
         End Function
 
         Public Function CheckRecExist(ByVal field As String, ByVal value As String, ByVal tableName As String, Optional ByVal condition As String = "") As Boolean Implements IUtilityService.CheckRecExist
-            Return Desc(field, tableName, field, value, condition) <> ""
+            Return Find(field, tableName, field, value, condition) IsNot Nothing
         End Function
 
         Public Function CurrencyRound(ByVal amount As Decimal, ByVal currencyCode As String) As Decimal Implements IUtilityService.CurrencyRound
@@ -157,7 +158,7 @@ Namespace Services
             Return Calendar.Round(amount, decimalPoint, roundOption)
         End Function
 
-        Public Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal fxSource As Integer = 0) As Decimal Implements IUtilityService.GetExchangeRate
+        Public Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, Optional ByVal qFundCode As String = "", Optional ByVal qStockCode As String = "", Optional ByVal fxSource As Integer = 0) As Decimal Implements IUtilityService.GetExchangeRate
             Return 1D
         End Function
 
@@ -182,10 +183,10 @@ Namespace Services
         End Function
 
         Public Function GetTranInvType(ByVal qFundCode As String, ByVal qStockCode As String, ByVal productType As String, ByVal tradeDate As Date, ByVal trnCode As String, ByVal isBuy As Boolean) As String Implements IUtilityService.GetTranInvType
-            Return Desc("qInvType", "aaAAAFundSdf", "qFundCode", qFundCode)
+            Return If(Find("qInvType", "aaAAAFundSdf", "qFundCode", qFundCode), "")
         End Function
 
-        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal securityType As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As String = "") As Boolean Implements IUtilityService.AutoCreateSecurity
+        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Integer = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
             Insert("aaAAASecuritySdf", "qStockCode", qStockCode, "StockName", stockName, "qProductType", productType)
             Return True
         End Function

@@ -7,11 +7,5 @@ Namespace DevExpress.LookAndFeel
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property UseDefaultLookAndFeel As Boolean = True
         Public Property UseWindowsXPTheme As Boolean
-
-        Public Sub SetSkinStyle(skinName As String)
-            Me.SkinName = skinName
-            Style = LookAndFeelStyle.Skin
-            UseDefaultLookAndFeel = False
-        End Sub
     End Class
 End Namespace

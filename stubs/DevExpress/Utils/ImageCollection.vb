@@ -16,7 +16,6 @@ Namespace DevExpress.Utils
 
         Public ReadOnly Property Images As New ImageCollectionImages()
         Public Property ImageStream As ImageCollectionStreamer
-        Public Property ImageSize As Size = New Size(16, 16)
 
         Public Sub InsertGalleryImage(name As String, path As String, image As Image, index As Integer)
             Images.Insert(Math.Min(index, Images.Count), image)

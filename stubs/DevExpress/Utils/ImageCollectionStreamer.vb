@@ -1,6 +1,5 @@
 ' Stand-in for the DevExpress WinForms suite: DevExpress.Utils.ImageCollectionStreamer (stored images, not kept).
 Namespace DevExpress.Utils
-    <Serializable>
     Public Class ImageCollectionStreamer
     End Class
 End Namespace

@@ -22,14 +22,7 @@ Namespace DevExpress.Utils
         End Property
 
         Public Property AllowHtmlText As Boolean
-        Public Property AutoPopDelay As Integer = 5000
-        Public Property InitialDelay As Integer = 500
-        Public Property ToolTipType As Object
-        Public Property Rounded As Boolean
-        Public Property ShowBeak As Boolean
-        Public Property ToolTipLocation As Object
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property AppearanceTitle As New AppearanceObject()
 
         Private m_Hint As System.Windows.Forms.ToolTip
 
@@ -39,7 +32,7 @@ Namespace DevExpress.Utils
             If f Is Nothing Then Return
             If m_Hint Is Nothing Then m_Hint = New System.Windows.Forms.ToolTip()
             Dim pt As System.Drawing.Point = f.PointToClient(System.Windows.Forms.Cursor.Position)
-            m_Hint.Show(text, f, pt.X + 12, pt.Y + 16, AutoPopDelay)
+            m_Hint.Show(text, f, pt.X + 12, pt.Y + 16, 5000)
         End Sub
 
         Public Sub HideHint()

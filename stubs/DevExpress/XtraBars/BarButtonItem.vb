@@ -4,8 +4,6 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
 
         Public Property ButtonStyle As BarButtonStyle = BarButtonStyle.Default
-        Public Property ActAsDropDown As Boolean
-        Public Property DropDownControl As Object
         Public Property Down As Boolean
 
         Friend Overrides Function CreateLink() As BarItemLink

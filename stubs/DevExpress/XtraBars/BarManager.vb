@@ -23,7 +23,6 @@ Namespace DevExpress.XtraBars
         Public Property Form As Control
         Public Property MaxItemId As Integer
         Public Property StatusBar As Bar
-        Public Property MainMenu As Bar
         Public Property AllowCustomization As Boolean = True
         Public Property AllowMoveBarOnToolbar As Boolean = True
         Public Property AllowQuickCustomization As Boolean = True
@@ -40,7 +39,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         ' Each bar becomes a ToolStrip in the dock control of its edge (or on the form).
-        Public Sub ShowBars()
+        Private Sub ShowBars()
             For Each strip In m_Strips
                 If strip.Parent IsNot Nothing Then strip.Parent.Controls.Remove(strip)
                 strip.Dispose()

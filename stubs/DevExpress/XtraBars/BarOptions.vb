@@ -5,7 +5,5 @@ Namespace DevExpress.XtraBars
         Public Property DrawDragBorder As Boolean = True
         Public Property UseWholeRow As Boolean
         Public Property MultiLine As Boolean
-        Public Property DrawSizeGrip As Boolean
-        Public Property AllowDelete As Boolean
     End Class
 End Namespace

@@ -17,10 +17,6 @@ Namespace DevExpress.XtraBars
             Return ItemLinks.Add(item)
         End Function
 
-        Public Sub AddItems(items As BarItem())
-            ItemLinks.AddRange(items)
-        End Sub
-
         Friend Overrides Function CreateLink() As BarItemLink
             Return New BarSubItemLink(Me)
         End Function

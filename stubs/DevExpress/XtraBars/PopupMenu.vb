@@ -25,10 +25,6 @@ Namespace DevExpress.XtraBars
             Return ItemLinks.Add(item)
         End Function
 
-        Public Sub AddItems(items As BarItem())
-            ItemLinks.AddRange(items)
-        End Sub
-
         Public Sub ShowPopup(screenPoint As Point)
             Dim strip As New ContextMenuStrip()
             AddLinks(strip.Items, ItemLinks)

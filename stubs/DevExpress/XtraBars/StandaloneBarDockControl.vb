@@ -4,6 +4,5 @@ Namespace DevExpress.XtraBars
         Inherits BarDockControl
 
         Public Property AutoSizeInLayoutControl As Boolean
-        Public Property IsVertical As Boolean
     End Class
 End Namespace

@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Views.Base
 Namespace DevExpress.XtraGrid
     Public Class GridControl
         Inherits UserControl
-        Implements ISupportInitialize
+        Implements ISupportInitialize, DevExpress.XtraPrinting.IBasePrintable
 
         Public Const InvalidRowHandle As Integer = -2147483648
         Public Const NewItemRowHandle As Integer = -2147483647
@@ -25,7 +25,7 @@ Namespace DevExpress.XtraGrid
             Grid.AutoGenerateColumns = False
             Grid.RowHeadersWidth = 24
             Grid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            Grid.BackgroundColor = Drawing.SystemColors.Window
+            Grid.BackgroundColor = System.Drawing.SystemColors.Window
             FooterLabel.Dock = DockStyle.Bottom
             FooterLabel.AutoSize = False
             FooterLabel.Height = 18
@@ -85,11 +85,15 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.SelectionChanged, Sub(s, e) If View IsNot Nothing Then View.Grid_SelectionChanged()
             AddHandler Grid.CellMouseClick, Sub(s, e) If View IsNot Nothing Then View.Grid_CellMouseClick(e)
             AddHandler Grid.ColumnHeaderMouseClick, Sub(s, e) If View IsNot Nothing Then View.Grid_ColumnHeaderMouseClick(e)
+            AddHandler Grid.CellParsing, Sub(s, e) If View IsNot Nothing Then View.Grid_CellParsing(e)
             AddHandler Grid.CellFormatting, Sub(s, e) If View IsNot Nothing Then View.Grid_CellFormatting(e)
             AddHandler Grid.CellPainting, Sub(s, e) If View IsNot Nothing Then View.Grid_CellPainting(e)
             AddHandler Grid.CellErrorTextNeeded, Sub(s, e) If View IsNot Nothing Then View.Grid_CellErrorTextNeeded(e)
             AddHandler HandleCreated, Sub(s, e) If View IsNot Nothing Then View.UpdateFooter()
-            AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler Grid.DataError, Sub(s, e)
+                                           e.ThrowException = False
+                                           If View IsNot Nothing Then View.Grid_DataError(e)
+                                       End Sub
             AddHandler Grid.ColumnWidthChanged, Sub(s, e)
                                                     Dim c As DevExpress.XtraGrid.Columns.GridColumn = TryCast(e.Column.Tag, DevExpress.XtraGrid.Columns.GridColumn)
                                                     If c IsNot Nothing Then c.WidthRaw = e.Column.Width

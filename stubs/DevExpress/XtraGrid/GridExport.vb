@@ -149,16 +149,16 @@ Namespace DevExpress.XtraGrid
         Sub Preview(view As ColumnView)
             Dim rows As List(Of String()) = TextRows(view)
             Dim index As Integer = 0
-            Dim pd As New Drawing.Printing.PrintDocument()
+            Dim pd As New System.Drawing.Printing.PrintDocument()
             AddHandler pd.BeginPrint, Sub(s, e) index = 0
             AddHandler pd.PrintPage,
                 Sub(s, e)
-                    Dim f As New Drawing.Font("Arial", 8)
+                    Dim f As New System.Drawing.Font("Arial", 8)
                     Dim y As Single = e.MarginBounds.Top
                     Dim colW As Single = e.MarginBounds.Width / Math.Max(1, rows(0).Length)
                     While index < rows.Count AndAlso y + f.Height <= e.MarginBounds.Bottom
                         For j = 0 To rows(index).Length - 1
-                            e.Graphics.DrawString(rows(index)(j), f, Drawing.Brushes.Black, New Drawing.RectangleF(e.MarginBounds.Left + j * colW, y, colW, f.Height))
+                            e.Graphics.DrawString(rows(index)(j), f, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.MarginBounds.Left + j * colW, y, colW, f.Height))
                         Next
                         y += f.Height
                         index += 1

@@ -13,6 +13,11 @@ Namespace DevExpress.XtraGrid
             Me.ShowInGroupColumnFooter = showInGroupColumnFooter
         End Sub
 
+        Public Sub New(summaryType As SummaryItemType, fieldName As String, showInGroupColumnFooter As DevExpress.XtraGrid.Columns.GridColumn, displayFormat As String, tag As Object)
+            Me.New(summaryType, fieldName, showInGroupColumnFooter, displayFormat)
+            Me.Tag = tag
+        End Sub
+
         Public Property ShowInGroupColumnFooter As DevExpress.XtraGrid.Columns.GridColumn
     End Class
 End Namespace

@@ -14,7 +14,6 @@ Namespace DevExpress.XtraLayout
         Public Property Location As Point
         Public Property Size As Size
         Public Property Visibility As Utils.LayoutVisibility = Utils.LayoutVisibility.Always
-        Public ReadOnly Property AppearanceItemCaption As New DevExpress.Utils.AppearanceObject()
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -32,7 +32,7 @@ Namespace DevExpress.XtraLayout
             ArrangeItems()
         End Sub
 
-        Public Sub ArrangeItems()
+        Private Sub ArrangeItems()
             For Each f In m_Frames
                 Controls.Remove(f)
                 f.Dispose()

@@ -9,7 +9,6 @@ Namespace DevExpress.XtraLayout
         Public Property Control As Control
         Public Property TextSize As Size
         Public Property MinSize As Size
-        Public Property MaxSize As Size
         Public ReadOnly Property OptionsTableLayoutItem As New OptionsTableLayoutItem()
     End Class
 End Namespace

@@ -3,7 +3,5 @@ Namespace DevExpress.XtraLayout
     Public Class OptionsTableLayoutItem
         Public Property ColumnIndex As Integer
         Public Property RowIndex As Integer
-        Public Property ColumnSpan As Integer = 1
-        Public Property RowSpan As Integer = 1
     End Class
 End Namespace

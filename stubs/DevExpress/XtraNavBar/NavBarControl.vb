@@ -46,7 +46,7 @@ Namespace DevExpress.XtraNavBar
             RefreshGroups()
         End Sub
 
-        Public Sub RefreshGroups()
+        Private Sub RefreshGroups()
             m_Layout.SuspendLayout()
             m_Layout.Controls.Clear()
             Dim w As Integer = Math.Max(50, ClientSize.Width - SystemInformation.VerticalScrollBarWidth - 8)

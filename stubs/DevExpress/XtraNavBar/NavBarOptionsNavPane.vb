@@ -3,6 +3,5 @@ Namespace DevExpress.XtraNavBar
     Public Class NavBarOptionsNavPane
         Public Property ExpandedWidth As Integer
         Public Property ShowOverflowPanel As Boolean = True
-        Public Property ShowExpandButton As Boolean = True
     End Class
 End Namespace

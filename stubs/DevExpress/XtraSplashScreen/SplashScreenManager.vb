@@ -13,7 +13,7 @@ Namespace DevExpress.XtraSplashScreen
             End Get
         End Property
 
-        Public Shared ReadOnly Property IsSplashFormVisible As Boolean
+        Private Shared ReadOnly Property IsSplashFormVisible As Boolean
             Get
                 Return s_Form IsNot Nothing AndAlso Not s_Form.IsDisposed AndAlso s_Form.Visible
             End Get

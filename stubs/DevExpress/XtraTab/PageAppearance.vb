@@ -2,9 +2,6 @@
 Namespace DevExpress.XtraTab
     Public Class PageAppearance
         Public ReadOnly Property Header As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property HeaderActive As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property HeaderHotTracked As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property HeaderDisabled As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property PageClient As New DevExpress.Utils.AppearanceObject()
     End Class
 End Namespace

@@ -3,12 +3,10 @@ Namespace DevExpress.XtraTab
     Public Class TabPageChangedEventArgs
         Inherits EventArgs
 
-        Public Sub New(prevPage As XtraTabPage, page As XtraTabPage)
-            Me.PrevPage = prevPage
+        Public Sub New(page As XtraTabPage)
             Me.Page = page
         End Sub
 
-        Public ReadOnly Property PrevPage As XtraTabPage
         Public ReadOnly Property Page As XtraTabPage
     End Class
 End Namespace

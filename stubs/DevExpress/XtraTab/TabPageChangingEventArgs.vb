@@ -3,8 +3,8 @@ Namespace DevExpress.XtraTab
     Public Class TabPageChangingEventArgs
         Inherits TabPageChangedEventArgs
 
-        Public Sub New(prevPage As XtraTabPage, page As XtraTabPage)
-            MyBase.New(prevPage, page)
+        Public Sub New(page As XtraTabPage)
+            MyBase.New(page)
         End Sub
 
         Public Property Cancel As Boolean

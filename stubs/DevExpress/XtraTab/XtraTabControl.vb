@@ -37,9 +37,7 @@ Namespace DevExpress.XtraTab
         Public Property HeaderButtonsShowMode As TabButtonShowMode = TabButtonShowMode.Default
         Public Property HeaderLocation As TabHeaderLocation = TabHeaderLocation.Top
         Public Property HeaderOrientation As TabOrientation = TabOrientation.Default
-        Public Property HeaderAutoFill As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Property TabPageWidth As Integer
-        Public Property ShowTabHeader As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Shadows Property ShowToolTips As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Shadows ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property AppearancePage As New PageAppearance()
@@ -98,9 +96,8 @@ Namespace DevExpress.XtraTab
                 Return
             End If
             If SelectedTabPage IsNot m_PrevPage Then
-                Dim prev As XtraTabPage = m_PrevPage
                 m_PrevPage = SelectedTabPage
-                RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, m_PrevPage))
+                RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(m_PrevPage))
             End If
         End Sub
 
@@ -129,7 +126,7 @@ Namespace DevExpress.XtraTab
         Protected Overrides Sub OnSelecting(e As TabControlCancelEventArgs)
             MyBase.OnSelecting(e)
             If m_Syncing OrElse m_Initializing OrElse e.Cancel Then Return
-            Dim args As New TabPageChangingEventArgs(SelectedTabPage, TryCast(e.TabPage, XtraTabPage))
+            Dim args As New TabPageChangingEventArgs(TryCast(e.TabPage, XtraTabPage))
             RaiseEvent SelectedPageChanging(Me, args)
             e.Cancel = args.Cancel
         End Sub

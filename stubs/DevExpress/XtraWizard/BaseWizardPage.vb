@@ -7,8 +7,6 @@ Namespace DevExpress.XtraWizard
 
         Private m_AllowNext As Boolean = True
         Private m_AllowBack As Boolean = True
-        Private m_AllowCancel As Boolean = True
-        Private m_AllowFinish As Boolean = True
 
         Public Property AllowNext As Boolean
             Get
@@ -26,26 +24,6 @@ Namespace DevExpress.XtraWizard
             End Get
             Set(value As Boolean)
                 m_AllowBack = value
-                OwnerCommandsChanged()
-            End Set
-        End Property
-
-        Public Property AllowCancel As Boolean
-            Get
-                Return m_AllowCancel
-            End Get
-            Set(value As Boolean)
-                m_AllowCancel = value
-                OwnerCommandsChanged()
-            End Set
-        End Property
-
-        Public Property AllowFinish As Boolean
-            Get
-                Return m_AllowFinish
-            End Get
-            Set(value As Boolean)
-                m_AllowFinish = value
                 OwnerCommandsChanged()
             End Set
         End Property

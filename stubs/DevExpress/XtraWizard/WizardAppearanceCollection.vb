@@ -3,7 +3,5 @@ Namespace DevExpress.XtraWizard
     Public Class WizardAppearanceCollection
         Public ReadOnly Property Page As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property PageTitle As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property AeroWizardTitle As New DevExpress.Utils.AppearanceObject()
-        Public ReadOnly Property ExteriorPage As New DevExpress.Utils.AppearanceObject()
     End Class
 End Namespace

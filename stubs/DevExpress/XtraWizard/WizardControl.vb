@@ -74,7 +74,7 @@ Namespace DevExpress.XtraWizard
                 Dim prev As BaseWizardPage = SelectedPage
                 Dim dir As Direction = If(Pages.IndexOf(value) < Pages.IndexOf(prev), Direction.Backward, Direction.Forward)
                 ShowPage(value)
-                RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(prev, value, dir))
+                RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(value, dir))
             End Set
         End Property
 
@@ -126,8 +126,7 @@ Namespace DevExpress.XtraWizard
             m_Next.Text = If(IsLastPage(), FinishText, NextText)
             m_Back.Visible = ShowBackButton AndAlso SelectedPageIndex > 0
             m_Back.Enabled = page Is Nothing OrElse page.AllowBack
-            m_Next.Enabled = page Is Nothing OrElse If(IsLastPage(), page.AllowFinish, page.AllowNext)
-            m_Cancel.Enabled = page Is Nothing OrElse page.AllowCancel
+            m_Next.Enabled = page Is Nothing OrElse IsLastPage() OrElse page.AllowNext
             Dim form As Form = FindForm()
             If form IsNot Nothing Then
                 If UseAcceptButton Then form.AcceptButton = m_Next
@@ -145,17 +144,17 @@ Namespace DevExpress.XtraWizard
             If target Is Nothing OrElse current Is Nothing Then Return
             Dim v As WizardPageValidatingEventArgs = current.ValidatePage(dir)
             If Not v.Valid Then
-                If Not String.IsNullOrEmpty(v.ErrorText) Then MessageBox.Show(v.ErrorText, Text, MessageBoxButtons.OK, v.ErrorIconType)
+                If Not String.IsNullOrEmpty(v.ErrorText) Then MessageBox.Show(v.ErrorText, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
-            Dim e As New WizardPageChangingEventArgs(current, target, dir)
+            Dim e As New WizardPageChangingEventArgs(target, dir)
             RaiseEvent SelectedPageChanging(Me, e)
             If e.Cancel OrElse e.Page Is Nothing OrElse e.Page Is current Then Return
             ShowPage(e.Page)
-            RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(current, e.Page, dir))
+            RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(e.Page, dir))
         End Sub
 
-        Public Sub PerformNext()
+        Private Sub PerformNext()
             If IsLastPage() Then
                 PerformFinish()
                 Return
@@ -166,18 +165,18 @@ Namespace DevExpress.XtraWizard
             MoveTo(Pages(SelectedPageIndex + 1), Direction.Forward)
         End Sub
 
-        Public Sub PerformBack()
+        Private Sub PerformBack()
             Dim e As New WizardCommandButtonClickEventArgs(SelectedPage)
             RaiseEvent PrevClick(Me, e)
             If e.Handled OrElse SelectedPageIndex <= 0 Then Return
             MoveTo(Pages(SelectedPageIndex - 1), Direction.Backward)
         End Sub
 
-        Public Sub PerformFinish()
+        Private Sub PerformFinish()
             RaiseEvent FinishClick(Me, New CancelEventArgs())
         End Sub
 
-        Public Sub PerformCancel()
+        Private Sub PerformCancel()
             RaiseEvent CancelClick(Me, New CancelEventArgs())
         End Sub
 

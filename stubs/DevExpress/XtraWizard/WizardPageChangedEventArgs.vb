@@ -3,13 +3,11 @@ Namespace DevExpress.XtraWizard
     Public Class WizardPageChangedEventArgs
         Inherits WizardPageEventArgs
 
-        Public Sub New(prevPage As BaseWizardPage, page As BaseWizardPage, direction As Direction)
+        Public Sub New(page As BaseWizardPage, direction As Direction)
             MyBase.New(page)
-            Me.PrevPage = prevPage
             Me.Direction = direction
         End Sub
 
-        Public ReadOnly Property PrevPage As BaseWizardPage
         Public ReadOnly Property Direction As Direction
     End Class
 End Namespace

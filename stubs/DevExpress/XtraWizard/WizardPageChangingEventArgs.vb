@@ -3,8 +3,8 @@ Namespace DevExpress.XtraWizard
     Public Class WizardPageChangingEventArgs
         Inherits WizardPageChangedEventArgs
 
-        Public Sub New(prevPage As BaseWizardPage, page As BaseWizardPage, direction As Direction)
-            MyBase.New(prevPage, page, direction)
+        Public Sub New(page As BaseWizardPage, direction As Direction)
+            MyBase.New(page, direction)
         End Sub
 
         Public Property Cancel As Boolean

@@ -10,6 +10,5 @@ Namespace DevExpress.XtraWizard
         Public ReadOnly Property Direction As Direction
         Public Property Valid As Boolean = True
         Public Property ErrorText As String = ""
-        Public Property ErrorIconType As System.Windows.Forms.MessageBoxIcon = System.Windows.Forms.MessageBoxIcon.Error
     End Class
 End Namespace

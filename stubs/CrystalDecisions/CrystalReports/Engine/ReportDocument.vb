@@ -13,6 +13,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public Property Name As String = ""
         Private m_File As String = ""
+        ''' <summary>The file the report was loaded from.</summary>
+        Public ReadOnly Property FilePath As String
+            Get
+                Return m_File
+            End Get
+        End Property
         Public ReadOnly Property ParameterFields As New ParameterFields()
         Public ReadOnly Property Database As New Database()
         Public ReadOnly Property ReportDefinition As New ReportDefinition()

@@ -29,7 +29,7 @@ Namespace DevExpress.Utils.Menu
 
         Public Event Click As EventHandler
 
-        Public Sub OnClick()
+        Private Sub OnClick()
             RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
 

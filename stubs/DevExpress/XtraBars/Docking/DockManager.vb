@@ -18,7 +18,6 @@ Namespace DevExpress.XtraBars.Docking
         Public ReadOnly Property RootPanels As New DockPanelCollection()
         Public ReadOnly Property HiddenPanels As New DockPanelCollection()
         Public ReadOnly Property TopZIndexControls As New List(Of String)
-        Public ReadOnly Property Panels As New DockPanelCollection()
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -27,23 +26,13 @@ Namespace DevExpress.XtraBars.Docking
             If Form Is Nothing Then Return
             For Each p In RootPanels
                 p.DockManager = Me
-                If Not Panels.Contains(p) Then Panels.Add(p)
                 If p.Parent Is Nothing Then Form.Controls.Add(p)
             Next
             For Each p In HiddenPanels
                 p.DockManager = Me
-                If Not Panels.Contains(p) Then Panels.Add(p)
                 p.Visibility = DockVisibility.Hidden
                 If p.Parent Is Nothing Then Form.Controls.Add(p)
             Next
         End Sub
-
-        Public Function AddPanel(dock As DockingStyle) As DockPanel
-            Dim p As New DockPanel() With {.Dock = dock, .DockManager = Me}
-            RootPanels.Add(p)
-            Panels.Add(p)
-            If Form IsNot Nothing Then Form.Controls.Add(p)
-            Return p
-        End Function
     End Class
 End Namespace

@@ -32,7 +32,6 @@ Namespace DevExpress.XtraBars.Docking
         Public Property DockVertical As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Property SavedDock As DockingStyle
         Public Property SavedIndex As Integer
-        Public Property SavedParent As DockPanel
         Public Property Tabbed As Boolean
         Public Property DockedAsTabbedDocument As Boolean
         Private m_ActiveChild As DockPanel

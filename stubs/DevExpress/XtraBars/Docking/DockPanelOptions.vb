@@ -7,6 +7,5 @@ Namespace DevExpress.XtraBars.Docking
         Public Property ShowAutoHideButton As Boolean = True
         Public Property ShowCloseButton As Boolean = True
         Public Property ShowMaximizeButton As Boolean = True
-        Public Property AllowDockFill As Boolean = True
     End Class
 End Namespace

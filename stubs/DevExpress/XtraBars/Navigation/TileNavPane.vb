@@ -30,7 +30,7 @@ Namespace DevExpress.XtraBars.Navigation
         End Sub
 
         ' Rebuilds the strip from the buttons and categories, with their current captions.
-        Public Sub RefreshElements()
+        Private Sub RefreshElements()
             Items.Clear()
             For Each b In Buttons
                 Dim el As NavElement = b

@@ -50,7 +50,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         ' Rebuilds the page menus, so that page visibility and captions show.
-        Public Sub RefreshPages()
+        Friend Sub RefreshPages()
             If m_Initializing OrElse Not IsHandleCreated Then Return
             ClearItems(m_Strip.Items)
             For Each page In Pages

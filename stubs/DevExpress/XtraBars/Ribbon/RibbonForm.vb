@@ -23,7 +23,5 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
 
         Public Property StatusBar As RibbonStatusBar
-        Public Property AllowFormGlass As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property RibbonVisibility As RibbonVisibility = RibbonVisibility.Auto
     End Class
 End Namespace

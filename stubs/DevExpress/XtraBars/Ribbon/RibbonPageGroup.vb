@@ -21,7 +21,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Tag As Object
         Public Property CaptionButtonVisible As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Property AllowTextClipping As Boolean = True
-        Public Property ShowCaptionButton As Boolean
         Public Property Page As RibbonPage
         Public ReadOnly Property ItemLinks As RibbonPageGroupItemLinkCollection
         Public ReadOnly Property ImageOptions As New BarItemImageOptions()

@@ -12,7 +12,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Ribbon As RibbonControl
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
 
-        Public Sub RefreshItems()
+        Friend Sub RefreshItems()
             ClearItems(Items)
             AddToolLinks(Items, ItemLinks)
         End Sub

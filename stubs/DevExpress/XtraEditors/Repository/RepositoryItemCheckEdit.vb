@@ -56,6 +56,9 @@ Namespace DevExpress.XtraEditors.Repository
         Public Function CreateViewInfo() As DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo
             Return New DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo(Me)
         End Function
+        Public Function CreatePainter() As DevExpress.XtraEditors.Drawing.CheckEditPainter
+            Return New DevExpress.XtraEditors.Drawing.CheckEditPainter()
+        End Function
         Public Event CheckedChanged As EventHandler
         Public Event CheckStateChanged As EventHandler
         Friend Sub RaiseCheckedChanged(sender As Object, e As EventArgs)

@@ -5,10 +5,8 @@ Namespace DevExpress.XtraTab.ViewInfo
 
         Public Sub New(page As XtraTabPage)
             Me.Page = page
-            Me.PrevPage = page
         End Sub
 
         Public ReadOnly Property Page As XtraTabPage
-        Public ReadOnly Property PrevPage As XtraTabPage
     End Class
 End Namespace

@@ -9,11 +9,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
             Bands = New GridBandCollection(Me, Nothing)
         End Sub
 
-        Public Sub New(grid As DevExpress.XtraGrid.GridControl)
-            Me.New()
-            Me.GridControl = grid
-        End Sub
-
         Public ReadOnly Property Bands As GridBandCollection
 
         Protected Friend Overrides Function CreateColumn() As GridColumn

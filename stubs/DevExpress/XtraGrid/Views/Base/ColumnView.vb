@@ -755,6 +755,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
+        Public Function ValidateEditor() As Boolean
+            Return PostEditor()
+        End Function
+
         Public Overrides Sub CloseEditor()
             If GridControl Is Nothing Then Return
             Dim g As DataGridView = GridControl.Grid
@@ -784,10 +788,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
         End Sub
 
-        Public ReadOnly Property ActiveEditor As Control
+        Public ReadOnly Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
             Get
                 If GridControl Is Nothing Then Return Nothing
-                Return GridControl.Grid.EditingControl
+                Return TryCast(GridControl.Grid.EditingControl, DevExpress.XtraEditors.BaseEdit)
             End Get
         End Property
 
@@ -1197,18 +1201,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             If Not GridControl.Grid.IsCurrentCellInEditMode Then Return
             Dim c As GridColumn = ColumnOf(e.ColumnIndex)
             If c Is Nothing Then Return
-            Dim value As Object = e.FormattedValue
+            If Not ValidateEditorValue(c, e.FormattedValue) Then e.Cancel = True
+        End Sub
+
+        ''' Parses the text the user typed, raises ValidatingEditor (and InvalidValueException); the value to post is kept as pending.
+        Private Function ValidateEditorValue(c As GridColumn, entered As Object) As Boolean
+            Dim value As Object = entered
             Dim t As Type = GetColumnType(c)
-            If TypeOf value Is String AndAlso t IsNot GetType(String) AndAlso t IsNot GetType(Object) Then
-                If CStr(value) = "" Then
-                    value = DBNull.Value
-                Else
-                    Try
-                        value = Convert.ChangeType(value, If(Nullable.GetUnderlyingType(t), t))
-                    Catch ex As Exception
-                        value = e.FormattedValue
-                    End Try
-                End If
+            Dim typed As Boolean = t IsNot GetType(String) AndAlso t IsNot GetType(Object)
+            If TypeOf value Is String AndAlso typed Then
+                value = ParseCellText(CStr(value), t)
+                If value Is Nothing Then value = entered
             End If
             Dim a As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(value)
             RaiseEvent ValidatingEditor(Me, a)
@@ -1218,14 +1221,61 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If ie.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError Then
                     MessageBox.Show(ie.ErrorText, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
-                If ie.ExceptionMode <> DevExpress.XtraEditors.Controls.ExceptionMode.Ignore Then
-                    e.Cancel = True
-                    Return
+                If ie.ExceptionMode <> DevExpress.XtraEditors.Controls.ExceptionMode.Ignore Then Return False
+            End If
+            ' the value goes in as parsed here, also where the grid's own parsing of the text fails
+            m_PendingValue = a.Value
+            m_HasPendingValue = Not (TypeOf a.Value Is String AndAlso typed)
+            Return True
+        End Function
+
+        ''' The value of a cell's text as the column's type ("(1,234.50)" is a number), Nothing when it is none.
+        Private Shared Function ParseCellText(text As String, t As Type) As Object
+            t = If(Nullable.GetUnderlyingType(t), t)
+            If text.Trim() = "" Then Return DBNull.Value
+            Dim ci As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+            If t Is GetType(Decimal) OrElse t Is GetType(Double) OrElse t Is GetType(Single) OrElse t Is GetType(Integer) OrElse t Is GetType(Long) OrElse t Is GetType(Short) Then
+                If text.Trim() = "-" Then Return Convert.ChangeType(0, t)
+                Dim d As Decimal
+                If Decimal.TryParse(text.Replace("%", ""), Globalization.NumberStyles.Any, ci, d) Then Return Convert.ChangeType(d, t)
+                Return Nothing
+            End If
+            If t Is GetType(DateTime) Then
+                Dim dt As DateTime
+                If DateTime.TryParse(text, ci, Globalization.DateTimeStyles.None, dt) Then Return dt
+                Return Nothing
+            End If
+            Try
+                Return Convert.ChangeType(text, t, ci)
+            Catch ex As Exception
+                Return Nothing
+            End Try
+        End Function
+
+        Friend Sub Grid_DataError(e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+            Dim g As DataGridView = GridControl.Grid
+            If Not m_HasPendingValue AndAlso g.IsCurrentCellInEditMode AndAlso g.EditingControl IsNot Nothing AndAlso IsValidRowHandle(e.RowIndex) Then
+                ' the grid could not parse the text (this happens before its validation under Mono)
+                Dim c As GridColumn = ColumnOf(e.ColumnIndex)
+                If c IsNot Nothing AndAlso Not ValidateEditorValue(c, g.EditingControl.Text) Then Return
+            End If
+            If m_HasPendingValue AndAlso IsValidRowHandle(e.RowIndex) Then
+                Dim c As GridColumn = ColumnOf(e.ColumnIndex)
+                m_HasPendingValue = False
+                If c IsNot Nothing Then
+                    e.Cancel = False
+                    PushCellValue(e.RowIndex, c, m_PendingValue)
                 End If
             End If
-            If Not Object.Equals(a.Value, value) Then
-                m_PendingValue = a.Value
-                m_HasPendingValue = True
+        End Sub
+
+        Friend Sub Grid_CellParsing(e As DataGridViewCellParsingEventArgs)
+            If Not TypeOf e.Value Is String OrElse e.DesiredType Is Nothing OrElse e.DesiredType Is GetType(String) OrElse e.DesiredType Is GetType(Object) Then Return
+            Dim v As Object = ParseCellText(CStr(e.Value), e.DesiredType)
+            If v IsNot Nothing Then
+                e.Value = v
+                e.ParsingApplied = True
             End If
         End Sub
 
@@ -1343,7 +1393,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim hi As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = CalcHitInfo(e.Location)
             Dim menu As New DevExpress.XtraGrid.Menu.GridViewMenu(TryCast(Me, DevExpress.XtraGrid.Views.Grid.GridView))
             Dim a As New DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs(menu, hi, e.Location)
-            a.MenuType = If(hi.InColumn, DevExpress.XtraGrid.Views.Grid.GridMenuType.Column, DevExpress.XtraGrid.Views.Grid.GridMenuType.Row)
             RaiseEvent PopupMenuShowing(Me, a)
             If a.Allow AndAlso a.Menu IsNot Nothing AndAlso a.Menu.Items.Count > 0 Then a.Menu.ShowPopup(GridControl, e.Location)
         End Sub

@@ -16,6 +16,5 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property HitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo
         Public Property Point As System.Drawing.Point
         Public Property Allow As Boolean = True
-        Public Property MenuType As DevExpress.XtraGrid.Views.Grid.GridMenuType = DevExpress.XtraGrid.Views.Grid.GridMenuType.Row
     End Class
 End Namespace

@@ -4,7 +4,7 @@ Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         Public Property RowHandle As Integer = DevExpress.XtraGrid.GridControl.InvalidRowHandle
         Public Property Column As DevExpress.XtraGrid.Columns.GridColumn
         Public Property HitPoint As System.Drawing.Point
-        Public Property HitTest As GridHitTest = GridHitTest.None
+        Friend Property HitTest As GridHitTest = GridHitTest.None
         Public Property View As DevExpress.XtraGrid.Views.Base.BaseView
 
         Public ReadOnly Property InRow As Boolean
@@ -18,12 +18,5 @@ Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
                 Return HitTest = GridHitTest.RowCell
             End Get
         End Property
-
-        Public ReadOnly Property InColumn As Boolean
-            Get
-                Return HitTest = GridHitTest.Column
-            End Get
-        End Property
-
     End Class
 End Namespace

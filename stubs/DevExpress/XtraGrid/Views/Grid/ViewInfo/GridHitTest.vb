@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress grid suite's DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest (what lies under a point).
 Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
-    Public Enum GridHitTest
+    Friend Enum GridHitTest
         None
         RowCell
         RowIndicator

@@ -1,8 +1,0 @@
-' The shared client of the LimitEngineService service reference.
-Namespace FendarenServices
-
-    Partial Public Module ServiceClients
-        Public LimitEngineService As RS_LimitEngine.LimitEngineServiceClient
-    End Module
-
-End Namespace

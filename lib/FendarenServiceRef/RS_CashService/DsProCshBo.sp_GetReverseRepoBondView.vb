@@ -1,0 +1,26 @@
+' Stand-in for the sp_GetReverseRepoBondView table of the typed dataset DsProCshBo (RS_CashService service reference).
+Namespace RS_CashService
+    Partial Public Class DsProCshBo
+
+        Public Class sp_GetReverseRepoBondViewDataTable
+            Inherits FendarenDataTable(Of sp_GetReverseRepoBondViewRow)
+
+            Public Sub New()
+                MyBase.New("sp_GetReverseRepoBondView", "UnitFaceValue", GetType(Decimal), "sendFreezeUnit", GetType(Decimal))
+            End Sub
+
+            Public Function Newsp_GetReverseRepoBondViewRow() As sp_GetReverseRepoBondViewRow
+                Return CType(NewRow(), sp_GetReverseRepoBondViewRow)
+            End Function
+        End Class
+
+        Public Class sp_GetReverseRepoBondViewRow
+            Inherits FendarenDataRow
+
+            Friend Sub New(ByVal builder As DataRowBuilder)
+                MyBase.New(builder)
+            End Sub
+        End Class
+
+    End Class
+End Namespace

@@ -1,0 +1,13 @@
+' Stand-in for the typed dataset DsProGenBo of the RS_CashService service reference (its tables are in DsProGenBo.TABLE.vb).
+Namespace RS_CashService
+
+    Partial Public Class DsProGenBo
+        Inherits DataSet
+
+        Public Sub New()
+            DataSetName = "DsProGenBo"
+        End Sub
+
+    End Class
+
+End Namespace

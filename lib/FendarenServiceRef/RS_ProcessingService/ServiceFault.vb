@@ -1,0 +1,14 @@
+' Stand-in for the fault detail of the RS_ProcessingService service reference.
+Imports System.Runtime.Serialization
+
+Namespace RS_ProcessingService
+
+    <DataContract()>
+    Public Class ServiceFault
+
+        <DataMember()>
+        Public Property StackTraceText As String
+
+    End Class
+
+End Namespace

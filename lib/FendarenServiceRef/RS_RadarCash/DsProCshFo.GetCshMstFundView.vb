@@ -1,0 +1,206 @@
+' Stand-in for the GetCshMstFundView table of the typed dataset DsProCshFo (RS_RadarCash service reference).
+Namespace RS_RadarCash
+    Partial Public Class DsProCshFo
+
+        Public Class GetCshMstFundViewDataTable
+            Inherits FendarenDataTable(Of GetCshMstFundViewRow)
+
+            Public Sub New()
+                MyBase.New("GetCshMstFundView", "AccruedInterest", GetType(Decimal), "CostFC", GetType(Int32), "CostSC", GetType(Decimal), "FreezeUnit", GetType(Int32), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "AssetClass", GetType(String), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "MVP", GetType(String), "RefPrice", GetType(Decimal), "UnGnLP", GetType(String), "ValueYTM", GetType(Decimal), "Weight", GetType(Decimal), "qDerType", GetType(String), "qProductType", GetType(String))
+            End Sub
+
+            Public Function NewGetCshMstFundViewRow() As GetCshMstFundViewRow
+                Return CType(NewRow(), GetCshMstFundViewRow)
+            End Function
+        End Class
+
+        Public Class GetCshMstFundViewRow
+            Inherits FendarenDataRow
+
+            Friend Sub New(ByVal builder As DataRowBuilder)
+                MyBase.New(builder)
+            End Sub
+
+            Public Property AccruedInterest As Decimal
+                Get
+                    Return GetValue(Of Decimal)("AccruedInterest")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("AccruedInterest") = value
+                End Set
+            End Property
+
+            Public Property CostFC As Integer
+                Get
+                    Return GetValue(Of Integer)("CostFC")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("CostFC") = value
+                End Set
+            End Property
+
+            Public Property CostSC As Decimal
+                Get
+                    Return GetValue(Of Decimal)("CostSC")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("CostSC") = value
+                End Set
+            End Property
+
+            Public Property FreezeUnit As Integer
+                Get
+                    Return GetValue(Of Integer)("FreezeUnit")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("FreezeUnit") = value
+                End Set
+            End Property
+
+            Public Property MarketValueFC As Double
+                Get
+                    Return GetValue(Of Double)("MarketValueFC")
+                End Get
+                Set(ByVal value As Double)
+                    Me("MarketValueFC") = value
+                End Set
+            End Property
+
+            Public Property MaturityDate As Date
+                Get
+                    Return GetValue(Of Date)("MaturityDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("MaturityDate") = value
+                End Set
+            End Property
+
+            Public Property Price As Decimal
+                Get
+                    Return GetValue(Of Decimal)("Price")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Price") = value
+                End Set
+            End Property
+
+            Public Property PurchaseDate As Date
+                Get
+                    Return GetValue(Of Date)("PurchaseDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("PurchaseDate") = value
+                End Set
+            End Property
+
+            Public Property PurchaseYTM As Decimal
+                Get
+                    Return GetValue(Of Decimal)("PurchaseYTM")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("PurchaseYTM") = value
+                End Set
+            End Property
+
+            Public Property qAssetClass As String
+                Get
+                    Return GetValue(Of String)("qAssetClass")
+                End Get
+                Set(ByVal value As String)
+                    Me("qAssetClass") = value
+                End Set
+            End Property
+
+            Public Property qIntSector As String
+                Get
+                    Return GetValue(Of String)("qIntSector")
+                End Get
+                Set(ByVal value As String)
+                    Me("qIntSector") = value
+                End Set
+            End Property
+
+            Public Property qKLSESector As String
+                Get
+                    Return GetValue(Of String)("qKLSESector")
+                End Get
+                Set(ByVal value As String)
+                    Me("qKLSESector") = value
+                End Set
+            End Property
+
+            Public Property qMasterID As String
+                Get
+                    Return GetValue(Of String)("qMasterID")
+                End Get
+                Set(ByVal value As String)
+                    Me("qMasterID") = value
+                End Set
+            End Property
+
+            Public Property qStockCode As String
+                Get
+                    Return GetValue(Of String)("qStockCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("qStockCode") = value
+                End Set
+            End Property
+
+            Public Property SectorName As String
+                Get
+                    Return GetValue(Of String)("SectorName")
+                End Get
+                Set(ByVal value As String)
+                    Me("SectorName") = value
+                End Set
+            End Property
+
+            Public Property StockCurrency As String
+                Get
+                    Return GetValue(Of String)("StockCurrency")
+                End Get
+                Set(ByVal value As String)
+                    Me("StockCurrency") = value
+                End Set
+            End Property
+
+            Public Property StockName As String
+                Get
+                    Return GetValue(Of String)("StockName")
+                End Get
+                Set(ByVal value As String)
+                    Me("StockName") = value
+                End Set
+            End Property
+
+            Public Property TTrade As Integer
+                Get
+                    Return GetValue(Of Integer)("TTrade")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("TTrade") = value
+                End Set
+            End Property
+
+            Public Property UnGnL As Decimal
+                Get
+                    Return GetValue(Of Decimal)("UnGnL")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("UnGnL") = value
+                End Set
+            End Property
+
+            Public Property UnitFaceValue As Decimal
+                Get
+                    Return GetValue(Of Decimal)("UnitFaceValue")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("UnitFaceValue") = value
+                End Set
+            End Property
+        End Class
+
+    End Class
+End Namespace

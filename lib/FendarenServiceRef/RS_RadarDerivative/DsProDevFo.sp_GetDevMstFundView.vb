@@ -1,0 +1,233 @@
+' Stand-in for the sp_GetDevMstFundView table of the typed dataset DsProDevFo (RS_RadarDerivative service reference).
+Namespace RS_RadarDerivative
+    Partial Public Class DsProDevFo
+
+        Public Class sp_GetDevMstFundViewDataTable
+            Inherits FendarenDataTable(Of sp_GetDevMstFundViewRow)
+
+            Public Sub New()
+                MyBase.New("sp_GetDevMstFundView", "AccruedInterest", GetType(Decimal), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Int32), "CostFC", GetType(Int32), "CostSC", GetType(Int32), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "qAssetClass", GetType(String), "qDerType", GetType(String), "qKLSESector", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "RefPrice", GetType(Decimal), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "ValueYTM", GetType(Decimal), "AssetClass", GetType(String), "FreezeUnit", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "MVP", GetType(String), "UnGnLP", GetType(String), "Weight", GetType(Decimal), "qIntSector", GetType(String), "qMasterID", GetType(String))
+            End Sub
+
+            Public Function Newsp_GetDevMstFundViewRow() As sp_GetDevMstFundViewRow
+                Return CType(NewRow(), sp_GetDevMstFundViewRow)
+            End Function
+        End Class
+
+        Public Class sp_GetDevMstFundViewRow
+            Inherits FendarenDataRow
+
+            Friend Sub New(ByVal builder As DataRowBuilder)
+                MyBase.New(builder)
+            End Sub
+
+            Public Property AccruedInterest As Decimal
+                Get
+                    Return GetValue(Of Decimal)("AccruedInterest")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("AccruedInterest") = value
+                End Set
+            End Property
+
+            Public Property AvgCost As Decimal
+                Get
+                    Return GetValue(Of Decimal)("AvgCost")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("AvgCost") = value
+                End Set
+            End Property
+
+            Public Property AvgCostSC As Integer
+                Get
+                    Return GetValue(Of Integer)("AvgCostSC")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("AvgCostSC") = value
+                End Set
+            End Property
+
+            Public Property CostFC As Integer
+                Get
+                    Return GetValue(Of Integer)("CostFC")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("CostFC") = value
+                End Set
+            End Property
+
+            Public Property CostSC As Integer
+                Get
+                    Return GetValue(Of Integer)("CostSC")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("CostSC") = value
+                End Set
+            End Property
+
+            Public Property MarketValueFC As Double
+                Get
+                    Return GetValue(Of Double)("MarketValueFC")
+                End Get
+                Set(ByVal value As Double)
+                    Me("MarketValueFC") = value
+                End Set
+            End Property
+
+            Public Property MaturityDate As Date
+                Get
+                    Return GetValue(Of Date)("MaturityDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("MaturityDate") = value
+                End Set
+            End Property
+
+            Public Property Price As Decimal
+                Get
+                    Return GetValue(Of Decimal)("Price")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("Price") = value
+                End Set
+            End Property
+
+            Public Property PurchaseDate As Date
+                Get
+                    Return GetValue(Of Date)("PurchaseDate")
+                End Get
+                Set(ByVal value As Date)
+                    Me("PurchaseDate") = value
+                End Set
+            End Property
+
+            Public Property PurchaseYTM As Decimal
+                Get
+                    Return GetValue(Of Decimal)("PurchaseYTM")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("PurchaseYTM") = value
+                End Set
+            End Property
+
+            Public Property qAssetClass As String
+                Get
+                    Return GetValue(Of String)("qAssetClass")
+                End Get
+                Set(ByVal value As String)
+                    Me("qAssetClass") = value
+                End Set
+            End Property
+
+            Public Property qDerType As String
+                Get
+                    Return GetValue(Of String)("qDerType")
+                End Get
+                Set(ByVal value As String)
+                    Me("qDerType") = value
+                End Set
+            End Property
+
+            Public Property qKLSESector As String
+                Get
+                    Return GetValue(Of String)("qKLSESector")
+                End Get
+                Set(ByVal value As String)
+                    Me("qKLSESector") = value
+                End Set
+            End Property
+
+            Public Property qProductType As String
+                Get
+                    Return GetValue(Of String)("qProductType")
+                End Get
+                Set(ByVal value As String)
+                    Me("qProductType") = value
+                End Set
+            End Property
+
+            Public Property qStockCode As String
+                Get
+                    Return GetValue(Of String)("qStockCode")
+                End Get
+                Set(ByVal value As String)
+                    Me("qStockCode") = value
+                End Set
+            End Property
+
+            Public Property RefPrice As Decimal
+                Get
+                    Return GetValue(Of Decimal)("RefPrice")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("RefPrice") = value
+                End Set
+            End Property
+
+            Public Property SectorName As String
+                Get
+                    Return GetValue(Of String)("SectorName")
+                End Get
+                Set(ByVal value As String)
+                    Me("SectorName") = value
+                End Set
+            End Property
+
+            Public Property StockCurrency As String
+                Get
+                    Return GetValue(Of String)("StockCurrency")
+                End Get
+                Set(ByVal value As String)
+                    Me("StockCurrency") = value
+                End Set
+            End Property
+
+            Public Property StockName As String
+                Get
+                    Return GetValue(Of String)("StockName")
+                End Get
+                Set(ByVal value As String)
+                    Me("StockName") = value
+                End Set
+            End Property
+
+            Public Property TTrade As Integer
+                Get
+                    Return GetValue(Of Integer)("TTrade")
+                End Get
+                Set(ByVal value As Integer)
+                    Me("TTrade") = value
+                End Set
+            End Property
+
+            Public Property UnGnL As Decimal
+                Get
+                    Return GetValue(Of Decimal)("UnGnL")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("UnGnL") = value
+                End Set
+            End Property
+
+            Public Property UnitFaceValue As Decimal
+                Get
+                    Return GetValue(Of Decimal)("UnitFaceValue")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("UnitFaceValue") = value
+                End Set
+            End Property
+
+            Public Property ValueYTM As Decimal
+                Get
+                    Return GetValue(Of Decimal)("ValueYTM")
+                End Get
+                Set(ByVal value As Decimal)
+                    Me("ValueYTM") = value
+                End Set
+            End Property
+        End Class
+
+    End Class
+End Namespace

@@ -1,0 +1,55 @@
+Imports FendarenServiceRef
+
+''' <summary>
+''' Lists the currency forward holdings. OK or a double click returns the focused holding as a
+''' one-row table through ReturnSelectedTran; Cancel returns Nothing.
+''' </summary>
+Public Class FormCurrencyFwdHolding
+    Private m_DTSelected As DataTable = Nothing
+    Private m_bFO As Boolean = True
+
+    ''' <summary>
+    ''' True for the front office screen, False for the back office one; it clears the last choice.
+    ''' </summary>
+    Public Sub Initialize(ByVal v_bFO As Boolean)
+        m_bFO = v_bFO
+        m_DTSelected = Nothing
+    End Sub
+
+    Private Sub LoadGrid()
+        Try
+            Grid_Data.DataSource = Nothing
+            Grid_Data.DataSource = FendarenServices.UtilityService.GetLookUpData("qMasterID|ParcelID|qFundCode|qStockCode|qTrnCode|qCPCode|qEventTrxID|qEvtDeclareID|TradeDate|AccDate|PurchaseDate|MaturityDate|PayDate|UnitFaceValue|TranPrice|fRefPrice|fTranRefPrice|WSPrice|WSProfit|WSSettledValue|SCNetProceed|SettCurrency|ContractNote|ValCode|NCD|CrossTrade|MasterBuyID|vaHedgeTagKey|Remarks", "BoAAAPositionMstHst", Nothing, Nothing, Nothing, "qMasterID")
+            GridView1.BestFitColumns()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    Public Function ReturnSelectedTran() As DataTable
+        Return m_DTSelected
+    End Function
+
+    Private Sub FormCurrencyFwdHolding_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Text = If(m_bFO, "Currency Forward Holding (Front Office)", "Currency Forward Holding (Back Office)")
+        LoadGrid()
+    End Sub
+
+    Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click, Grid_Data.DoubleClick
+        Try
+            If GridView1.FocusedRowHandle >= 0 Then
+                Dim dr As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+                m_DTSelected = dr.Table.Clone()
+                m_DTSelected.ImportRow(dr)
+                Me.Close()
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    Private Sub BtnCancel_Click(sender As Object, e As EventArgs) Handles BtnCancel.Click
+        m_DTSelected = Nothing
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,186 @@
+' Stand-in for the application server's CashService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_CashService
+
+Namespace Services
+
+    Partial Public Class CashService
+        Implements ICashService
+
+        Public Function AddBatchCashReservation(ByVal dsa As DsProCshBo.BoAAACashReservationTrnDataTable) As Boolean Implements ICashService.AddBatchCashReservation
+            Save(dsa)
+            Return True
+        End Function
+
+        Public Function AddCashReservation(ByVal FundCode As String, ByVal Currency As String, ByVal ReserveDate As Date, ByVal ReserveEndDate As Date, ByVal Remarks As String, ByVal Amount As Double, ByVal Mode As String, ByVal ReserveID As String) As Boolean Implements ICashService.AddCashReservation
+            Return Upsert("BoAAACashReservationTrn", 1, "qReserveID", If(String.IsNullOrEmpty(ReserveID), NextNo("CR"), ReserveID), "qFundCode", FundCode, "qCurrencyCode", Currency, "ReserveDate", ReserveDate, "ReserveDateTill", ReserveEndDate, "Remarks", Remarks, "Amount", Amount, "KeyInDate", Date.Now)
+        End Function
+
+        Public Sub AMLTOMSUploadChecking(ByRef dtCol As DataTable, ByVal DataCase As Integer) Implements ICashService.AMLTOMSUploadChecking
+            CheckBatch(dtCol, "securitycode", "aaAAASecuritySdf", "qStockCode", "paymentregioncountry", "aaAAACountrySdf", "qCountryID")
+        End Sub
+
+        Public Sub BatchPlacementChecking(ByRef dtCol As DataTable, ByVal CasePlacement As Integer) Implements ICashService.BatchPlacementChecking
+            CheckBatch(dtCol, "fund", "aaAAAFundSdf", "qFundCode", "fi", "aaAAACounterPartySdf", "qCPCode", "currency", "aaAAACurrencySdf", "qCurrencyCode", "custodian", "aaAAACounterPartySdf", "qCPCode")
+        End Sub
+
+        Public Sub BatchPlacementReversal(ByVal DTCashRev As DataTable, ByVal ceRevBackDated As Boolean) Implements ICashService.BatchPlacementReversal
+            Save(DTCashRev)
+        End Sub
+
+        Public Function CancelCashReservation(ByVal DTCsh As DataTable, ByRef Msg As String) As Boolean Implements ICashService.CancelCashReservation
+            Save(DTCsh)
+            Msg = ""
+            Return True
+        End Function
+
+        Public Sub CancelTradeFoCshPositionTrnByID(ByVal qCshTrnID As String, ByVal U_ID As String, ByVal g_dtSysNow As Date) Implements ICashService.CancelTradeFoCshPositionTrnByID
+        End Sub
+
+        Public Function DownloadAllSettledMaturity(ByVal g_CurrentCompanyID As String, ByVal TradeDate As Date, ByVal Fund As String, ByVal U_ID As String) As DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable Implements ICashService.DownloadAllSettledMaturity
+            Return Filtered(New DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable, "qCompanyID", g_CurrentCompanyID, "TradeDate", TradeDate, "U_ID", U_ID)
+        End Function
+
+        Public Function DownloadMaturity(ByVal Currency As String, ByVal BizDate As Date, ByVal BizDate2 As Date, ByVal LazBizDate As Date, ByVal SecDesc As String, ByVal FundCode As String, ByVal Trustee As String, ByVal U_ID As String) As DataTable Implements ICashService.DownloadMaturity
+            Return Filtered(Table("BoCshPositionMstHst").Clone())
+        End Function
+
+        Public Function DownloadMaturityProposeDeal(ByVal g_CurrentCompanyID As String, ByVal ValueDate As Date, ByVal StringValue As String) As DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable Implements ICashService.DownloadMaturityProposeDeal
+            Return Filtered(New DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable, "qCompanyID", g_CurrentCompanyID, "ValueDate", ValueDate)
+        End Function
+
+        Public Function DownloadOmnibusMaturity(ByVal g_CurrentCompanyID As String, ByVal BizDate As Date) As DsProCshBo.pBoCshDownloadOmnibusMaturityDataTable Implements ICashService.DownloadOmnibusMaturity
+            Return Filtered(New DsProCshBo.pBoCshDownloadOmnibusMaturityDataTable, "qCompanyID", g_CurrentCompanyID)
+        End Function
+
+        Public Function DownloadPlacement(ByVal g_CurrentCompanyID As String, ByVal MaturityDate As Date, ByVal CPCode As String, ByVal FundCode As String, ByVal arg4 As Integer, ByVal Currency As String, ByVal U_ID As String) As DsProCshFo.FoCshPositionTrnDataTable Implements ICashService.DownloadPlacement
+            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable, "qCompanyID", g_CurrentCompanyID, "MaturityDate", MaturityDate, "qCPCode", CPCode, "qFundCode", FundCode, "U_ID", U_ID)
+        End Function
+
+        Public Function EditPlacement(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean Implements ICashService.EditPlacement
+            Save(PlacementDT)
+            Return True
+        End Function
+
+        Public Function ExecuteProposeDeal(ByVal PlacementDT As DsProCshFo.FoCshProposeTrnDataTable) As Boolean Implements ICashService.ExecuteProposeDeal
+            Save(PlacementDT)
+            Return True
+        End Function
+
+        Public Function executeQuickCashAdjustment(ByVal qMasterID As String, ByVal PurchaseYTM As Integer, ByVal AccDate As Date, ByVal MaturityDate As Date, ByRef errMsg As String) As Boolean Implements ICashService.executeQuickCashAdjustment
+            errMsg = ""
+            Return True
+        End Function
+
+        Public Function GetAllFoCash() As DsProCshFo.sp_GetPlacementandProposeDealDataTable Implements ICashService.GetAllFoCash
+            Return FilteredFrom("FoCshPositionTrn", New DsProCshFo.sp_GetPlacementandProposeDealDataTable)
+        End Function
+
+        Public Function GetBankCharges(ByVal TrnCode As String, ByVal SettleDate As Date, ByVal GlobalCurr As String, ByVal MaxCharges As Double, ByVal MaxAmount As Double, ByVal CompanyID As String) As DsProCshBo.sp_CalcBankChargesDataTable Implements ICashService.GetBankCharges
+            Return Filtered(New DsProCshBo.sp_CalcBankChargesDataTable, "qCompanyID", CompanyID)
+        End Function
+
+        Public Function GetCashCurrentHoldingByFundNTradeDate(ByVal fcode As String, ByVal adate As Date) As DataTable Implements ICashService.GetCashCurrentHoldingByFundNTradeDate
+            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+        End Function
+
+        Public Function GetCashFlowTrnByBizDateNStockCurr(ByVal Currency As String, ByVal BoBizDate As Date, ByVal arg2 As Integer, ByVal Fundcode As String, ByVal g_CurrentCompanyID As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements ICashService.GetCashFlowTrnByBizDateNStockCurr
+            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "qFundCode", Fundcode, "qCompanyID", g_CurrentCompanyID)
+        End Function
+
+        Public Function GetCashHoldingByFundGrpCode(ByVal FundGrpCode As String) As DsProGenBo.v_BoAAAPositionMstHstDataTable Implements ICashService.GetCashHoldingByFundGrpCode
+            Return Filtered(New DsProGenBo.v_BoAAAPositionMstHstDataTable, "qFundGrpCode", FundGrpCode)
+        End Function
+
+        Public Function GetCashHoldingByStockCode(ByVal StockCodePrefix As String) As dsProGenBo.v_BoAAAPositionMstHstDataTable Implements ICashService.GetCashHoldingByStockCode
+            Return Filtered(New dsProGenBo.v_BoAAAPositionMstHstDataTable)
+        End Function
+
+        Public Function GetCshHoldingForNorrotor(ByVal qFundCode As String, ByVal qCPCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal MaturityPrinciple As String, ByVal InterestRate As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements ICashService.GetCshHoldingForNorrotor
+            Return Filtered(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", qFundCode, "qCPCode", qCPCode)
+        End Function
+
+        Public Function GetFoCshBankDetail(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements ICashService.GetFoCshBankDetail
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable)
+        End Function
+
+        Public Function GetMarginByqFacilityID(ByVal qFacilityId As String) As DsProGenBo.BoAAAManualJournalTrnDataTable Implements ICashService.GetMarginByqFacilityID
+            Return Filtered(New DsProGenBo.BoAAAManualJournalTrnDataTable, "qFacilityId", qFacilityId)
+        End Function
+
+        Public Function GetMissOutMaturedCshHoldingToGenerateMaturity(ByVal StockCycle As Integer, ByVal Startdate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable Implements ICashService.GetMissOutMaturedCshHoldingToGenerateMaturity
+            Return Filtered(New DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable, "qFundCode", FundCode, "qStockCode", StockCode)
+        End Function
+
+        Public Function GetOmnibusFundsList(ByVal g_CurrentCompanyID As String, ByVal arg1 As String, ByVal PortCode As String) As DsProCshBo.pBoCshOmnibusFundsSelectDataTable Implements ICashService.GetOmnibusFundsList
+            Return Filtered(New DsProCshBo.pBoCshOmnibusFundsSelectDataTable, "qCompanyID", g_CurrentCompanyID)
+        End Function
+
+        Public Function GetOmnibusGroupingList(ByVal g_CurrentCompanyID As String, ByVal BizDate As Date, ByVal FundCode As String) As DsProCshBo.pBoCshOmnibusGroupSelectDataTable Implements ICashService.GetOmnibusGroupingList
+            Return Filtered(New DsProCshBo.pBoCshOmnibusGroupSelectDataTable, "qCompanyID", g_CurrentCompanyID, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal arg0 As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ICashService.GetPositionTrnByqTrnCodeqMasterID
+            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qMasterID", qMasterID)
+        End Function
+
+        Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal arg1 As String, ByVal Trade As Date) As DataTable Implements ICashService.GetPositionTrnbyTrnCodeFundCodeTradeDate
+            Return Filtered(Table("BoAAAPositionTrn").Clone())
+        End Function
+
+        Public Function GetTransactionbyGroupID(ByVal ParcelID As String) As DsProCshBo.BoAAAPositionTrnDataTable Implements ICashService.GetTransactionbyGroupID
+            Return Filtered(New DsProCshBo.BoAAAPositionTrnDataTable, "ParcelID", ParcelID)
+        End Function
+
+        Public Function GetTransactionbyqEventTrxID(ByVal qEventTrxID As String) As DsProCshBo.BoAAAPositionTrnDataTable Implements ICashService.GetTransactionbyqEventTrxID
+            Return Filtered(New DsProCshBo.BoAAAPositionTrnDataTable, "qEventTrxID", qEventTrxID)
+        End Function
+
+        Public Function GetUpliftmentListing(ByVal FundCode As String, ByVal dePreMatureDate As Date, ByVal dePreMatureDate2 As Date) As DataTable Implements ICashService.GetUpliftmentListing
+            Return Filtered(Table("FoCshPositionTrn").Clone())
+        End Function
+
+        Public Function ListCashReservationTrn(ByVal FundCode As String, ByVal ReserveDate As Date) As DataTable Implements ICashService.ListCashReservationTrn
+            Return RowsWhere(Table("BoAAACashReservationTrn").Clone(), Function(r) Matches(r, {"qFundCode", If(FundCode = "" OrElse FundCode.Contains("%"), Nothing, FundCode)}) AndAlso (IsDBNull(r("ReserveDateTill")) OrElse CDate(ToType(r("ReserveDateTill"), GetType(Date))) >= ReserveDate.Date))
+        End Function
+
+        Public Function ReverseCashMultipleEvent(ByVal TrxId As String, ByVal OverWriteAccDate As Boolean, ByVal OverWriteAccDate2 As Boolean) As Boolean Implements ICashService.ReverseCashMultipleEvent
+            Return True
+        End Function
+
+        Public Function ReverseMargin(ByVal qEventTrxID As String) As Boolean Implements ICashService.ReverseMargin
+            Return True
+        End Function
+
+        Public Function ReverseRepoUpdateThreshold(ByVal DTCollateral As DataTable) As Boolean Implements ICashService.ReverseRepoUpdateThreshold
+            Save(DTCollateral)
+            Return True
+        End Function
+
+        Public Function ReverseReverseBondView(ByVal FundCode As String, ByVal dePlacementDate As Date, ByVal deMaturityDate As Date) As DsProCshBo.sp_GetReverseRepoBondViewDataTable Implements ICashService.ReverseReverseBondView
+            Return Filtered(New DsProCshBo.sp_GetReverseRepoBondViewDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function ReverseReverseRepoRecord(ByVal EventTrxId As String, ByVal FacilityId As String, ByVal ceBackDate As Boolean, ByVal ceBackDate2 As Boolean) As Boolean Implements ICashService.ReverseReverseRepoRecord
+            Return True
+        End Function
+
+        Public Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal arg1 As String, ByVal Currency As String) As Boolean Implements ICashService.SaveFundBankDetail
+            Save(BankDetail)
+            Return True
+        End Function
+
+        Public Function SellBA(ByVal EventTrxID As String, ByVal AccDate As Date, ByVal BuyYTM As Double, ByVal ValueDate As Date, ByVal FinancialInstitutionCode As String, ByVal Desc As String) As Boolean Implements ICashService.SellBA
+            Return True
+        End Function
+
+        Public Function UpdateCashFlowTrn(ByVal qCshID As String, ByVal SettlementLegFlag As Integer) As Boolean Implements ICashService.UpdateCashFlowTrn
+            Return True
+        End Function
+
+        Public Sub UploadBankChargestoMJ(ByVal DT2 As DsProCshBo.sp_CalcBankChargesDataTable, ByVal SettleDate As Date, ByVal CompanyID As String, ByVal GlobalCurr As String, ByVal TrnCode As String) Implements ICashService.UploadBankChargestoMJ
+            Save(DT2)
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,201 @@
+' Stand-in for the application server's RadarCashService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_RadarCash
+
+Namespace Services
+
+    Partial Public Class RadarCashService
+        Implements IRadarCashService
+
+        Public Function CheckCashFlowExists(ByVal arg0 As String, ByVal Currency As String) As Boolean Implements IRadarCashService.CheckCashFlowExists
+            Return True
+        End Function
+
+        Public Sub ClearPlacements(ByVal arg0 As Integer) Implements IRadarCashService.ClearPlacements
+        End Sub
+
+        Public Sub DeleteAllFoCshPositionTrn() Implements IRadarCashService.DeleteAllFoCshPositionTrn
+        End Sub
+
+        Public Sub DeleteBufferSetting(ByVal FundCode As String) Implements IRadarCashService.DeleteBufferSetting
+        End Sub
+
+        Public Sub DeleteFoCshProposeDeal(ByVal FoCshProposeTrn As DsProCshFo.FoCshProposeTrnDataTable) Implements IRadarCashService.DeleteFoCshProposeDeal
+            Save(FoCshProposeTrn)
+        End Sub
+
+        Public Function EditPlacementOmnibus(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean Implements IRadarCashService.EditPlacementOmnibus
+            Save(PlacementDT)
+            Return True
+        End Function
+
+        Public Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarCashService.EmailPlacementSlip
+            Return ""
+        End Function
+
+        Public Sub FENNODEXCashFlowInsertDeleteCCCBRPFP(ByVal ceTodayPlacement As Boolean, ByVal ceCBCC As Boolean, ByVal ceExcludeUnsettle As Boolean) Implements IRadarCashService.FENNODEXCashFlowInsertDeleteCCCBRPFP
+        End Sub
+
+        Public Function Get_FoCshBankDetailByFund_Currency(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements IRadarCashService.Get_FoCshBankDetailByFund_Currency
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable)
+        End Function
+
+        Public Function GetAllPlacementExceptCbyFundGrpCode(ByVal FundGrpCode As String) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetAllPlacementExceptCbyFundGrpCode
+            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable, "qFundGrpCode", FundGrpCode)
+        End Function
+
+        Public Function GetCashByFundGrp(ByVal FundGrpCode As String) As DsProCshFo.FoCshFundViewDataTable Implements IRadarCashService.GetCashByFundGrp
+            Return FilteredFrom("FoCshPositionTrn", New DsProCshFo.FoCshFundViewDataTable, "qFundGrpCode", FundGrpCode)
+        End Function
+
+        Public Function GetCashFlowBySettlementLegFlagCurr(ByVal arg0 As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCashFlowBySettlementLegFlagCurr
+            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable)
+        End Function
+
+        Public Function GetCashLimitEngine(ByVal BreachDT As DsProCshFo.BreachDTDataTable, ByVal EditMode As Boolean) As DataTable Implements IRadarCashService.GetCashLimitEngine
+            Return Filtered(Table("sp_GenGlobalLimit").Clone())
+        End Function
+
+        Public Function GetCashPoolFundComponent(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal SectionPF As Integer, ByVal arg6 As Integer, ByVal PCR As String, ByVal QFND As String) As DsProCshFo.sp_GenCashPoolFundComponentDataTable Implements IRadarCashService.GetCashPoolFundComponent
+            Return Filtered(New DsProCshFo.sp_GenCashPoolFundComponentDataTable)
+        End Function
+
+        Public Function GetCashProjection(ByVal Adtdate As Date, ByVal FundCode As String, ByVal CycleID As Integer) As DsProCshFo.sp_GenCashProjectionDataTable Implements IRadarCashService.GetCashProjection
+            Return Filtered(New DsProCshFo.sp_GenCashProjectionDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetCashProjectionSummary(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummary
+            Return Filtered(Table("sp_GenCashProjection").Clone())
+        End Function
+
+        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
+            Return Filtered(Table("sp_GenCashProjectionSummaryTodaySettFlag").Clone())
+        End Function
+
+        Public Function GetCashProjectionSummaryTotalSumSameDate(ByVal arg0 As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummaryTotalSumSameDate
+            Return Filtered(Table("sp_GenCashProjection").Clone())
+        End Function
+
+        Public Function GetCashProjectionSummarywithGLBankBalance(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummarywithGLBankBalance
+            Return Filtered(Table("sp_GenCashProjection").Clone())
+        End Function
+
+        Public Function GetCashTrnListingByFundAndDate(ByVal szFundCode As String, ByVal Trad As Date) As DataTable Implements IRadarCashService.GetCashTrnListingByFundAndDate
+            Return Filtered(Table("FoCshPositionTrn").Clone())
+        End Function
+
+        Public Function GetCashTrnListingByFundGrpTradeDate(ByVal StrFundGrp As String, ByVal Trade As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarCashService.GetCashTrnListingByFundGrpTradeDate
+            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable)
+        End Function
+
+        Public Function GetCshFlowByIDDateFundNType(ByVal arg0 As String, ByVal TBDate As Date, ByVal KeyValue As String, ByVal arg3 As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCshFlowByIDDateFundNType
+            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable)
+        End Function
+
+        Public Function GetCshMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProCshFo.GetCshMstFundViewDataTable Implements IRadarCashService.GetCshMstFundView
+            Return Filtered(New DsProCshFo.GetCshMstFundViewDataTable, "qFundGrpCode", FundGrpCode)
+        End Function
+
+        Public Function GetCshProposeDealMatureToday(ByVal BizDate As Date, ByVal LazBizDate As Date, ByVal Currency As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarCashService.GetCshProposeDealMatureToday
+            Return Filtered(New DsProGenBo.BoAAAPositionMstHstDataTable)
+        End Function
+
+        Public Function GetDataByFundAndValuedDate(ByVal fundcode As String, ByVal g_CurrentCompanyID As String, ByVal valDate As Date) As DsProCshFo.FoCshProposeTrnDataTable Implements IRadarCashService.GetDataByFundAndValuedDate
+            Return Filtered(New DsProCshFo.FoCshProposeTrnDataTable, "qFundCode", fundcode, "qCompanyID", g_CurrentCompanyID)
+        End Function
+
+        Public Function getDataForRptCshHolding(ByVal HistoryDate1 As Date, ByVal MaturityDate1 As Date, ByVal FundCode As String, ByVal arg3 As String) As DsProCshFo.sp_RptCshHoldingDataTable Implements IRadarCashService.getDataForRptCshHolding
+            Return Filtered(New DsProCshFo.sp_RptCshHoldingDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function getDataForRptCshPlacementSlip(ByVal Trustee As String, ByVal FI As String, ByVal PrintPageFlagPlacement As String, ByVal arg3 As String) As dsProCshFo.rptCshPlacementSlipToTrusteeDataTable Implements IRadarCashService.getDataForRptCshPlacementSlip
+            Return FilteredFrom("FoCshPositionTrn", New dsProCshFo.rptCshPlacementSlipToTrusteeDataTable)
+        End Function
+
+        Public Function GetFoCshBufferSettingByFundCode(ByVal qFundCode As String) As DsProCshFo.FoCshBufferSettingSdfDataTable Implements IRadarCashService.GetFoCshBufferSettingByFundCode
+            Return Filtered(New DsProCshFo.FoCshBufferSettingSdfDataTable, "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetFoCshPositionTrnTranApproval(ByVal CAClass As String, ByVal DtBizDate As Date) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetFoCshPositionTrnTranApproval
+            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable)
+        End Function
+
+        Public Function GetFoCshProposeTrnByCshTrnID(ByVal qCshTrnID As String) As DsProCshFo.FoCshProposeTrnDataTable Implements IRadarCashService.GetFoCshProposeTrnByCshTrnID
+            Return Filtered(New DsProCshFo.FoCshProposeTrnDataTable, "qCshTrnID", qCshTrnID)
+        End Function
+
+        Public Function GetFoCshTranByBreachID(ByVal BreachID As String) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetFoCshTranByBreachID
+            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable)
+        End Function
+
+        Public Function GetGlobalLimit(ByVal GetBoBizDate As Date) As DsProCshBo.sp_GenGlobalLimitDataTable Implements IRadarCashService.GetGlobalLimit
+            Return Filtered(New DsProCshBo.sp_GenGlobalLimitDataTable)
+        End Function
+
+        Public Function GetMaxPrintPage() As Integer Implements IRadarCashService.GetMaxPrintPage
+            Return 0
+        End Function
+
+        Public Function GetRptCashFlowDetails(ByVal PlaceFlag As String, ByVal FundCode As String, ByVal ProcessingDate As Date, ByVal PrintPageFlag As Integer) As DsProCshFo.sp_RptRCCashFlowDetailsDataTable Implements IRadarCashService.GetRptCashFlowDetails
+            Return Rows(New DsProCshFo.sp_RptRCCashFlowDetailsDataTable, "qFundCode", If(FundCode = "" OrElse FundCode = "%%", Nothing, FundCode))
+        End Function
+
+        Public Function GetRCashSODCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable Implements IRadarCashService.GetRCashSODCashAvailable
+            Return Filtered(New DsProCshFo.sp_GenRCSODCashAvailableDataTable)
+        End Function
+
+        Public Function GetRCBankDetails(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal Currency As String) As DsProCshFo.sp_GenRCBankDetailDataTable Implements IRadarCashService.GetRCBankDetails
+            Return Filtered(New DsProCshFo.sp_GenRCBankDetailDataTable)
+        End Function
+
+        Public Function GetRepoMaturityByPaymentEntity(ByVal DatePlaced As Date, ByVal PaymentEntity As String) As DsProCshFo.sp_GetRepoMaturityByPaymentEntityDataTable Implements IRadarCashService.GetRepoMaturityByPaymentEntity
+            Return Filtered(New DsProCshFo.sp_GetRepoMaturityByPaymentEntityDataTable, "DatePlaced", DatePlaced, "PaymentEntity", PaymentEntity)
+        End Function
+
+        Public Function ImportCFNorrotor(ByRef msg As String) As Boolean Implements IRadarCashService.ImportCFNorrotor
+            msg = ""
+            Return True
+        End Function
+
+        Public Sub Update_FoCshBankDetail(ByVal DtResult As DsProCshFo._FoCshBankDetailDataTable) Implements IRadarCashService.Update_FoCshBankDetail
+            Save(DtResult)
+        End Sub
+
+        Public Sub UpdateBufferSetting(ByVal ExtCode As String, ByVal StockCode As String, ByVal Source As String) Implements IRadarCashService.UpdateBufferSetting
+        End Sub
+
+        Public Sub UpdateFoCshPositionTrn(ByVal CashData As DsProCshFo.FoCshPositionTrnDataTable) Implements IRadarCashService.UpdateFoCshPositionTrn
+            Save(CashData)
+        End Sub
+
+        Public Sub UpdateFoCshProposeTrn(ByVal FoCshProposeTrn As DsProCshFo.FoCshProposeTrnDataTable) Implements IRadarCashService.UpdateFoCshProposeTrn
+            Save(FoCshProposeTrn)
+        End Sub
+
+        Public Sub UpdatePostionTrnCashRollOverFlagByEventID(ByVal qEventTrxID As String, ByVal CshRollOverFlag As String, ByVal U_ID As String) Implements IRadarCashService.UpdatePostionTrnCashRollOverFlagByEventID
+        End Sub
+
+        Public Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As Date, ByVal Adjustment As Date, ByVal Adjustment2 As Date, ByVal U_ID As String) As Boolean Implements IRadarCashService.UpdatePostionTrnTranIncomeByEventID
+            Return True
+        End Function
+
+        Public Function UploadCashPlacement(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean Implements IRadarCashService.UploadCashPlacement
+            Save(PlacementDT)
+            Return True
+        End Function
+
+        Public Function UploadCashPoolFund(ByVal lcAmount As Double, ByVal lcUnit As Double, ByVal lcFundCode As String, ByVal Price As Double, ByVal PricingCurrency As String, ByVal DTFund As DsProCshFo.sp_GenCashPoolFundComponentDataTable) As Boolean Implements IRadarCashService.UploadCashPoolFund
+            Save(DTFund)
+            Return True
+        End Function
+
+        Public Function GetFoCshBufferSetting() As DsProCshFo.FoCshBufferSettingSdfDataTable Implements IRadarCashService.GetFoCshBufferSetting
+            Return Filtered(New DsProCshFo.FoCshBufferSettingSdfDataTable)
+        End Function
+
+        Public Function GetCashPoolFund() As DsProCshFo.CashPoolFundDataTable Implements IRadarCashService.GetCashPoolFund
+            Return Filtered(New DsProCshFo.CashPoolFundDataTable)
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,199 @@
+' Stand-in for the application server's RadarDerivativeService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_RadarDerivative
+
+Namespace Services
+
+    Partial Public Class RadarDerivativeService
+        Implements IRadarDerivativeService
+
+        Public Sub AssignGENLimit(ByVal DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String) Implements IRadarDerivativeService.AssignGENLimit
+            Save(DTSelect)
+        End Sub
+
+        Public Sub DeleteYCurve(ByVal DateValue As Date, ByVal qBenchmarkCode As String, ByVal TenorYr As String) Implements IRadarDerivativeService.DeleteYCurve
+        End Sub
+
+        Public Function ExecuteDevEvent(ByVal DTDESetup As DsProDevBo.spGenDerEventDataTable, ByVal KO As Boolean, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByRef ErrorValue As String, ByVal HandlingFee As String, ByVal rgHFSplitMethod As String, ByVal Coupon As Boolean, ByVal Fixing As Boolean) As Boolean Implements IRadarDerivativeService.ExecuteDevEvent
+            Save(DTDESetup)
+            ErrorValue = ""
+            Return True
+        End Function
+
+        Public Function GenDerEvent(ByVal GetBoBizDate As Date, ByVal DerType As String, ByVal FundGroup As String, ByVal StockCode As String, ByVal FundCoID As String, ByVal AgentCode As String) As DsProDevBo.spGenDerEventDataTable Implements IRadarDerivativeService.GenDerEvent
+            Return Filtered(New DsProDevBo.spGenDerEventDataTable, "qStockCode", StockCode, "qAgentCode", AgentCode)
+        End Function
+
+        Public Sub GENEvent(ByVal DtTempPT As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal NewStockCode As String, ByVal DerType As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal MaturityDate As Date, ByVal PurchaseDate As Date, ByVal RiskCP As String, ByVal TradeCP As String, ByVal Currency As String, ByVal AssetAccType As String, ByVal ParcelAve As String, ByVal ValMethod As String, ByVal InvType As String, ByVal Price As String, ByVal Yield As String, ByVal ExcelBasis As Integer, ByVal InterestRate As String, ByVal Frequency As String, ByVal LCD As Date, ByVal NCD As Date, ByVal FirstPmtDate As Date, ByVal PmtFormula As Integer, ByVal mmRemarks As String, ByVal arg27 As String) Implements IRadarDerivativeService.GENEvent
+            Save(DtTempPT)
+        End Sub
+
+        Public Function GenLNKMaturity(ByVal dt2 As DataTable, ByVal MatAccDate As Date, ByVal MatSettDate As Date) As Boolean Implements IRadarDerivativeService.GenLNKMaturity
+            Save(dt2)
+            Return True
+        End Function
+
+        Public Function GetaAnalyticDataByAnalyticIDNType(ByVal AnalyticID As String, ByVal arg1 As String) As dsProRskPa.aaAAAAnalyticDataSdfDataTable Implements IRadarDerivativeService.GetaAnalyticDataByAnalyticIDNType
+            Return Filtered(New dsProRskPa.aaAAAAnalyticDataSdfDataTable)
+        End Function
+
+        Public Function GetAccrInterest(ByVal StartSettleDate As Date, ByVal MaturityDate As Date, ByVal PrincipalAmt As Double, ByVal Yield As Double, ByVal ExcelBasis As Integer, ByVal BaseCurr As String) As Double Implements IRadarDerivativeService.GetAccrInterest
+            Return 0
+        End Function
+
+        Public Function GetBondAnalyticsData(ByVal FundCode As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String) As dsProRskPa.spBondAnalyticsDataTable Implements IRadarDerivativeService.GetBondAnalyticsData
+            Return Filtered(New dsProRskPa.spBondAnalyticsDataTable, "qFundCode", FundCode, "qBenchmarkCode", BenchmarkCode)
+        End Function
+
+        Public Function GetBondAnalyticsSingleBond(ByVal FundCode As String, ByVal BondCode As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String, ByVal T1UFVChg As Double, ByVal PriceCurr As Double, ByVal PurchaseYTM As Double) As dsProRskPa.spBondAnalyticsSingleBondDataTable Implements IRadarDerivativeService.GetBondAnalyticsSingleBond
+            Return Filtered(New dsProRskPa.spBondAnalyticsSingleBondDataTable, "qFundCode", FundCode, "qBenchmarkCode", BenchmarkCode, "PriceCurr", PriceCurr, "PurchaseYTM", PurchaseYTM)
+        End Function
+
+        Public Function GetCurFWDMaturityList(ByVal Cycle As String, ByVal FundCode As String) As DsProDevFo.pGetCurFWDMaturityListDataTable Implements IRadarDerivativeService.GetCurFWDMaturityList
+            Return Filtered(New DsProDevFo.pGetCurFWDMaturityListDataTable, "qCycle", Cycle, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetCurGrpID(ByVal FOGrpID As String) As DsProDevFo.FoCurOrderTrnDataTable Implements IRadarDerivativeService.GetCurGrpID
+            Return Filtered(New DsProDevFo.FoCurOrderTrnDataTable)
+        End Function
+
+        Public Function GetCurHedgeFWDMstDrill(ByVal FundCode As String, ByVal Currency As String) As DsProDevFo.pGetCurHedgeFWDMstListDataTable Implements IRadarDerivativeService.GetCurHedgeFWDMstDrill
+            Return Filtered(New DsProDevFo.pGetCurHedgeFWDMstListDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetCurHedgeOthMstDrill(ByVal FundCode As String, ByVal Currency As String) As DsProDevFo.pGetCurHedgeOthAssetMstListDataTable Implements IRadarDerivativeService.GetCurHedgeOthMstDrill
+            Return Filtered(New DsProDevFo.pGetCurHedgeOthAssetMstListDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetCurrencyHedgeData(ByVal FundCode As String) As DsProDevFo.spFoFWDGetCurHedgeDataDataTable Implements IRadarDerivativeService.GetCurrencyHedgeData
+            Return Filtered(New DsProDevFo.spFoFWDGetCurHedgeDataDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetDEVMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProDevFo.sp_GetDevMstFundViewDataTable Implements IRadarDerivativeService.GetDEVMstFundView
+            Return Filtered(New DsProDevFo.sp_GetDevMstFundViewDataTable, "qFundGrpCode", FundGrpCode)
+        End Function
+
+        Public Function GetFoCurOrdTrnByCurOrdID(ByVal qCurTrnID As String) As DsProDevFo.FoCurOrderTrnDataTable Implements IRadarDerivativeService.GetFoCurOrdTrnByCurOrdID
+            Return Filtered(New DsProDevFo.FoCurOrderTrnDataTable, "qCurTrnID", qCurTrnID)
+        End Function
+
+        Public Function GetFoDEVMstFundView(ByVal FundGrpCode As String) As DsProDevFo.FoDevMstFundViewDataTable Implements IRadarDerivativeService.GetFoDEVMstFundView
+            Return Filtered(New DsProDevFo.FoDevMstFundViewDataTable, "qFundGrpCode", FundGrpCode)
+        End Function
+
+        Public Function GetFundAnalyticsData(ByVal FundCode As String, ByVal SamStartDate As Date, ByVal SamEndDate As Date, ByVal SimMethod As String) As dsProRskPa.spFundAnalyticsDataTable Implements IRadarDerivativeService.GetFundAnalyticsData
+            Return Filtered(New dsProRskPa.spFundAnalyticsDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetFundAnalyticsSingleStock(ByVal FundCode As String, ByVal StockCode As String, ByVal SamStartDate As Date, ByVal SamEndDate As Date) As dsProRskPa.spFundAnalyticsSingleStockDataTable Implements IRadarDerivativeService.GetFundAnalyticsSingleStock
+            Return Filtered(New dsProRskPa.spFundAnalyticsSingleStockDataTable, "qFundCode", FundCode, "qStockCode", StockCode)
+        End Function
+
+        Public Function GetFundTWRR(ByVal FundCode As String, ByVal SamEndDate As Date) As dsProRskPa.sp_GetFundTWRRDataTable Implements IRadarDerivativeService.GetFundTWRR
+            Return Filtered(New dsProRskPa.sp_GetFundTWRRDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetFWDTrnListValCode(ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date) As DsProDevBo.pGetFWDTrnValCodeDataTable Implements IRadarDerivativeService.GetFWDTrnListValCode
+            Return Filtered(New DsProDevBo.pGetFWDTrnValCodeDataTable, "qFundCode", FundCode, "qStockCode", StockCode, "TradeDate", TradeDate)
+        End Function
+
+        Public Function GetGENTrnListing(ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarDerivativeService.GetGENTrnListing
+            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", FundCode, "qStockCode", StockCode, "TradeDate", TradeDate)
+        End Function
+
+        Public Function GetLNKFoTrnByOrderID(ByVal OrderID As String) As DsProDevFo.FoLnkPositionTrnDataTable Implements IRadarDerivativeService.GetLNKFoTrnByOrderID
+            Return Filtered(New DsProDevFo.FoLnkPositionTrnDataTable)
+        End Function
+
+        Public Function GetLNKFoTrnByTrnID(ByVal TrnID As String) As DsProDevFo.FoLnkPositionTrnDataTable Implements IRadarDerivativeService.GetLNKFoTrnByTrnID
+            Return Filtered(New DsProDevFo.FoLnkPositionTrnDataTable)
+        End Function
+
+        Public Function GetLNKHoldingForMaturity(ByVal arg0 As String, ByVal FundCode As String, ByVal Cycle As String, ByVal arg3 As String, ByVal DerType As String) As DsProGenBo.pvBoAAAPositionMstHstGetDCIHoldingForMaturityDataTable Implements IRadarDerivativeService.GetLNKHoldingForMaturity
+            Return Filtered(New DsProGenBo.pvBoAAAPositionMstHstGetDCIHoldingForMaturityDataTable, "qFundCode", FundCode, "qCycle", Cycle)
+        End Function
+
+        Public Function GetLNKStatusDesc(ByVal Status As String) As String Implements IRadarDerivativeService.GetLNKStatusDesc
+            Return ""
+        End Function
+
+        Public Function GetLNKTrnListing(ByVal FundCode As String, ByVal TradeDate As Date, ByVal LP As String) As DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable Implements IRadarDerivativeService.GetLNKTrnListing
+            Return Filtered(New DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable, "qFundCode", FundCode, "TradeDate", TradeDate)
+        End Function
+
+        Public Function GetSelectedYCurve(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String) As dsProRskPa.aaAAAYieldCurveHstDataTable Implements IRadarDerivativeService.GetSelectedYCurve
+            Return Filtered(New dsProRskPa.aaAAAYieldCurveHstDataTable, "qBenchmarkCode", BenchmarkCode)
+        End Function
+
+        Public Function GetSimDailyStockRtn(ByVal GetDTStockCodeList As String) As dsProRskPa.pGetSimDailyStockRtnDataTable Implements IRadarDerivativeService.GetSimDailyStockRtn
+            Return Filtered(New dsProRskPa.pGetSimDailyStockRtnDataTable)
+        End Function
+
+        Public Function GetYieldCurveByDate(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String) As dsProRskPa.pGetYieldCurveByDateDataTable Implements IRadarDerivativeService.GetYieldCurveByDate
+            Return Filtered(New dsProRskPa.pGetYieldCurveByDateDataTable, "qBenchmarkCode", BenchmarkCode)
+        End Function
+
+        Public Function LoadGENHoldingbyFundNStock(ByVal FundCode As String, ByVal StockCode As String) As DataTable Implements IRadarDerivativeService.LoadGENHoldingbyFundNStock
+            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+        End Function
+
+        Public Function ReverseGENEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date) As Boolean Implements IRadarDerivativeService.ReverseGENEvent
+            Save(ToTable)
+            Return True
+        End Function
+
+        Public Function ReverseLNKEvent(ByVal ToTable As DataTable, ByVal arg1 As Boolean, ByVal RevAccDate As Date, ByVal RevMatAccDate As Date) As Boolean Implements IRadarDerivativeService.ReverseLNKEvent
+            Save(ToTable)
+            Return True
+        End Function
+
+        Public Function RunBADeepMining(ByVal FundCode As String, ByVal DMStockCode As String, ByVal EndDate As Date, ByVal DMMDur As Double, ByVal calcDurTolerance As String, ByVal calcTop As String) As dsProRskPa.spBADeepMiningDataTable Implements IRadarDerivativeService.RunBADeepMining
+            Return Filtered(New dsProRskPa.spBADeepMiningDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function RunDeepMining(ByVal FundCode As String, ByVal SamEndDate As Date, ByVal ProductType As String, ByVal calcTargetPerc As String, ByVal calcTop As String) As dsProRskPa.spFADeepMiningDataTable Implements IRadarDerivativeService.RunDeepMining
+            Return Filtered(New dsProRskPa.spFADeepMiningDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Sub SaveFoCurrencyOrderTrn(ByVal PlacementDT As DsProDevFo.FoCurOrderTrnDataTable) Implements IRadarDerivativeService.SaveFoCurrencyOrderTrn
+            Save(PlacementDT)
+        End Sub
+
+        Public Function SaveFOFWDTrn(ByVal DTView As DataTable, ByVal arg1 As Boolean, ByVal arg2 As Boolean) As Boolean Implements IRadarDerivativeService.SaveFOFWDTrn
+            Save(DTView)
+            Return True
+        End Function
+
+        Public Function SaveLNKFoTrn(ByVal qLnkTrnID As String, ByVal qLnkOrderID As String, ByVal qFundCode As String, ByVal qCurrencyCode As String, ByVal qFloatCurrency As String, ByVal qStockCode As String, ByVal DefaultDate As Date, ByVal DefaultDate2 As Date, ByVal DefaultDate3 As Date, ByVal MaturityDate As Date, ByVal DefaultDate4 As Date, ByVal Tenor As Integer, ByVal gccAmount As Integer, ByVal PurchaseYTM As Integer, ByVal calcYTBank As Decimal, ByVal ExpiryRate As Decimal, ByVal fRefPrice As Decimal, ByVal MaturityProfit As Integer, ByVal gccWSProfit As Integer, ByVal MaturityProfit2 As Integer, ByVal gccRepresentative As String, ByVal qCPCode As String, ByVal mmRemarks As String, ByVal TrnStatus As String, ByVal nLast As Double, ByVal arg25 As String, ByVal gccInstructionID As String, ByVal TreasuryDealer As String, ByVal qCurrencyPair As String, ByVal SettCurr As String, ByVal calcParticipateRate As Integer, ByVal UnderlyingAsset As String, ByVal DayCountBasis As Integer, ByVal ValCode As String, ByVal qDerType As String, ByVal TrnCode As String, ByVal calcLNPrice As Decimal, Optional ByVal arg37 As Integer = 0, Optional ByVal arg38 As Integer = 0, Optional ByVal MaturityProfit3 As Integer = 0, Optional ByVal ConvertUnderlying As Boolean = False, Optional ByVal arg41 As Integer = 0, Optional ByVal arg42 As Integer = 0, Optional ByVal qMasterID As String = "") As Boolean Implements IRadarDerivativeService.SaveLNKFoTrn
+            Return True
+        End Function
+
+        Public Sub UpdateaaAAAYieldCurveHst(ByVal DTYieldCurve As dsProRskPa.aaAAAYieldCurveHstDataTable) Implements IRadarDerivativeService.UpdateaaAAAYieldCurveHst
+            Save(DTYieldCurve)
+        End Sub
+
+        Public Sub UpdateFoCurOrdTrn(ByVal PlacementDT As DsProDevFo.FoCurOrderTrnDataTable) Implements IRadarDerivativeService.UpdateFoCurOrdTrn
+            Save(PlacementDT)
+        End Sub
+
+        Public Sub UpdateFOLNKTran(ByVal DTFoTrn As DsProDevFo.FoLnkPositionTrnDataTable) Implements IRadarDerivativeService.UpdateFOLNKTran
+            Save(DTFoTrn)
+        End Sub
+
+        Public Function UpdateFWDValCode(ByVal ToTable As DataTable, ByRef ErrMsg As String) As Boolean Implements IRadarDerivativeService.UpdateFWDValCode
+            Save(ToTable)
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function UpdFWDMaturityAmt(ByVal DT As DataTable) As Boolean Implements IRadarDerivativeService.UpdFWDMaturityAmt
+            Save(DT)
+            Return True
+        End Function
+
+        Public Function GetLNKFoTrn() As DsProDevFo.FoLnkPositionTrnDataTable Implements IRadarDerivativeService.GetLNKFoTrn
+            Return Filtered(New DsProDevFo.FoLnkPositionTrnDataTable)
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,95 @@
+' Stand-in for the application server's RadarLoanService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_RadarLoan
+
+Namespace Services
+
+    Partial Public Class RadarLoanService
+        Implements IRadarLoanService
+
+        Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As Object Implements IRadarLoanService.GenAgingAnalysis
+            Return Nothing
+        End Function
+
+        Public Function GetBorrowerCode(ByVal BorrowerCode As String) As DSProLonBo.BoLonBorrowerSdfDataTable Implements IRadarLoanService.GetBorrowerCode
+            Return Filtered(New DSProLonBo.BoLonBorrowerSdfDataTable, "qBorrowerCode", BorrowerCode)
+        End Function
+
+        Public Function GetCollateralMst(ByVal LoanAccCode As String) As DSProLonBo.BoLonCollateralMstDataTable Implements IRadarLoanService.GetCollateralMst
+            Return Filtered(New DSProLonBo.BoLonCollateralMstDataTable, "qLoanAccCode", LoanAccCode)
+        End Function
+
+        Public Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal arg1 As String) As DataTable Implements IRadarLoanService.GetCurLoanHolding
+            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+        End Function
+
+        Public Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal arg1 As String, ByVal MaturityDate As Date) As DataTable Implements IRadarLoanService.GetCurLoanHoldingForLoanMaturity
+            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+        End Function
+
+        Public Function GetFreqDesc(ByVal arg0 As String) As String Implements IRadarLoanService.GetFreqDesc
+            Return ""
+        End Function
+
+        Public Function GetFreqSelectedIndex(ByVal CalcFreq As String) As Integer Implements IRadarLoanService.GetFreqSelectedIndex
+            Return 0
+        End Function
+
+        Public Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal arg3 As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable Implements IRadarLoanService.GetLoanAppByLoanAccCodeNAppDate
+            Return FilteredFrom("BoLonApplicationSdf", New DSProLonBo.pvGetLoanAppDataForApprovalDataTable, "qLoanAccCode", LoanAccCode)
+        End Function
+
+        Public Function GetLoanAppDetails(ByVal LoanAccCode As String) As DSProLonBo.BoLonApplicationSdfDataTable Implements IRadarLoanService.GetLoanAppDetails
+            Return Filtered(New DSProLonBo.BoLonApplicationSdfDataTable, "qLoanAccCode", LoanAccCode)
+        End Function
+
+        Public Function GetLoanAppMstByAccCode(ByVal LoanAccCode As String) As DSProLonBo.BoLonApplicationMstSdfDataTable Implements IRadarLoanService.GetLoanAppMstByAccCode
+            Return Filtered(New DSProLonBo.BoLonApplicationMstSdfDataTable, "qLoanAccCode", LoanAccCode)
+        End Function
+
+        Public Function GetLoanAppMstByAccCodeView(ByVal LoanAccCode As String) As DSProLonBo.pvBoLonApplicationMstSdfDataTable Implements IRadarLoanService.GetLoanAppMstByAccCodeView
+            Return FilteredFrom("BoLonApplicationMstSdf", New DSProLonBo.pvBoLonApplicationMstSdfDataTable)
+        End Function
+
+        Public Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date) As DataTable Implements IRadarLoanService.GetLoanProjSchedule
+            Return Filtered(Table("GetLoanProjSchedule").Clone())
+        End Function
+
+        Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
+            Return Filtered(Table("BoAAAPositionTrn").Clone())
+        End Function
+
+        Public Function GetPymtStructure(ByVal arg0 As String) As String Implements IRadarLoanService.GetPymtStructure
+            Return ""
+        End Function
+
+        Public Function GetSecAgentCode(ByVal SecAgentCode As String) As DSProLonBo.BoLonSecAgentSdfDataTable Implements IRadarLoanService.GetSecAgentCode
+            Return Filtered(New DSProLonBo.BoLonSecAgentSdfDataTable)
+        End Function
+
+        Public Function ReverseLoanEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date) As Boolean Implements IRadarLoanService.ReverseLoanEvent
+            Save(ToTable)
+            Return True
+        End Function
+
+        Public Sub UpdateBorrowerCode(ByVal DTBorrower As DSProLonBo.BoLonBorrowerSdfDataTable) Implements IRadarLoanService.UpdateBorrowerCode
+            Save(DTBorrower)
+        End Sub
+
+        Public Sub UpdateLonApp(ByVal LoanApp As DSProLonBo.BoLonApplicationSdfDataTable, ByVal arg1 As Boolean, ByVal LoanAccCode As String, ByVal CollateralMst As DSProLonBo.BoLonCollateralMstDataTable) Implements IRadarLoanService.UpdateLonApp
+            Save(LoanApp)
+            Save(CollateralMst)
+        End Sub
+
+        Public Function UpdateLonAppMst(ByVal LoanApp As DSProLonBo.BoLonApplicationSdfDataTable, ByVal LonAppMst As DSProLonBo.BoLonApplicationMstSdfDataTable) As Boolean Implements IRadarLoanService.UpdateLonAppMst
+            Save(LoanApp)
+            Save(LonAppMst)
+            Return True
+        End Function
+
+        Public Sub UpdateSecAgentCode(ByVal DTSecAgent As DSProLonBo.BoLonSecAgentSdfDataTable) Implements IRadarLoanService.UpdateSecAgentCode
+            Save(DTSecAgent)
+        End Sub
+
+    End Class
+
+End Namespace

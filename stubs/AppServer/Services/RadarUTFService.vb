@@ -1,0 +1,386 @@
+' Stand-in for the application server's RadarUTFService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_RadarUTF
+
+Namespace Services
+
+    Partial Public Class RadarUTFService
+        Implements IRadarUTFService
+
+        Public Function AddFeeAccrualToGrid(ByVal FundCode As String, ByVal FeeType As String, ByVal FeeCalcMethod As String, ByVal BaseValue As String, ByVal AssetClass As String, ByVal SettleCode As String, ByVal mmFormula As String, ByVal Fields As String, ByVal Cycle As String, ByVal Frequency As String, ByVal LeapYrMethod As String, ByVal Currency As String, ByVal Index As String) As DataTable Implements IRadarUTFService.AddFeeAccrualToGrid
+            Return Filtered(Table("AddFeeAccrualToGrid").Clone())
+        End Function
+
+        Public Function CancelFOUTFTrn(ByVal TrnIDList As String) As Boolean Implements IRadarUTFService.CancelFOUTFTrn
+            Return True
+        End Function
+
+        Public Sub CancelIncomeDistEvent(ByVal selectedEvents As String, ByRef ErrMsg As String) Implements IRadarUTFService.CancelIncomeDistEvent
+            ErrMsg = ""
+        End Sub
+
+        Public Function CancelInterSwitch(ByVal Data As DataTable, ByVal rgMode As Integer, ByRef Msg As String) As Boolean Implements IRadarUTFService.CancelInterSwitch
+            Save(Data)
+            Msg = ""
+            Return True
+        End Function
+
+        Public Sub DeleteIncomeDistMethodByStock(ByVal StockCode As String) Implements IRadarUTFService.DeleteIncomeDistMethodByStock
+        End Sub
+
+        Public Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarUTFService.EmailOrderSlip
+            Return ""
+        End Function
+
+        Public Function GenerateRSPDeductionFile(ByVal U_ID As String) As String Implements IRadarUTFService.GenerateRSPDeductionFile
+            Return ""
+        End Function
+
+        Public Function GetaaUTFAttributeCodeSdfByAttributeCode(ByVal AttriCode As String) As DsProUTFFo.aaUTFAttributeCodeSdfDataTable Implements IRadarUTFService.GetaaUTFAttributeCodeSdfByAttributeCode
+            Return Filtered(New DsProUTFFo.aaUTFAttributeCodeSdfDataTable)
+        End Function
+
+        Public Function GetaaUTFAttributeSdfByAttributeCodeNAttribute(ByVal AttributeCode As String, ByVal Attribute As String) As DsProUTFFo.aaUTFAttributeSdfDataTable Implements IRadarUTFService.GetaaUTFAttributeSdfByAttributeCodeNAttribute
+            Return Filtered(New DsProUTFFo.aaUTFAttributeSdfDataTable, "AttributeCode", AttributeCode, "Attribute", Attribute)
+        End Function
+
+        Public Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProUTFFo.BoUTFProcessSequenceSdfDataTable Implements IRadarUTFService.GetAllProcessSequecebyRootScript
+            Return Filtered(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetAtiveCampaignCode(ByVal TradeDate As Date, ByVal FundAgentCode As String) As String Implements IRadarUTFService.GetAtiveCampaignCode
+            Return ""
+        End Function
+
+        Public Function GetCompanyIDByStockCode(ByVal Stockcode As String) As String Implements IRadarUTFService.GetCompanyIDByStockCode
+            Return Desc("qCompanyID", "aaUTFSecurityPdf", "qStockCode", Stockcode)
+        End Function
+
+        Public Function GetCrCnSummaryByValueDate(ByVal StartDate As Date, ByVal EndDate As Date, ByVal UTFUniverse As String, ByVal StockCode As String, ByVal UTFProcessGrp As String) As DsProUTFFo.pGetCrCnSumbyValueDateDataTable Implements IRadarUTFService.GetCrCnSummaryByValueDate
+            Return Filtered(New DsProUTFFo.pGetCrCnSumbyValueDateDataTable, "qStockCode", StockCode)
+        End Function
+
+        Public Function GetCurentUTFHolding(ByVal gccFundCode As String, ByVal StockCode As String) As Decimal Implements IRadarUTFService.GetCurentUTFHolding
+            Return 0
+        End Function
+
+        Public Function GetCurrentUnitsValueforRedemption(ByVal TradeDate As Date, ByVal FundCode As String, ByVal FundFrom As String, ByVal OrderID As String, ByVal AgentFrom As String, ByVal FundCompanyID As String) As DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable Implements IRadarUTFService.GetCurrentUnitsValueforRedemption
+            Return Filtered(New DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetCurUTFCorpList(ByVal TBasis As Boolean, ByVal TBasis2 As Date, ByVal Stock As String) As DsProUTFFo.pBoAAAPositionMstHstSelectUTFCurCorpDataTable Implements IRadarUTFService.GetCurUTFCorpList
+            Return Filtered(New DsProUTFFo.pBoAAAPositionMstHstSelectUTFCurCorpDataTable)
+        End Function
+
+        Public Function GetDailyIncomeDistribution(ByVal DailyStockCode As String, ByVal yyyy As String, ByVal yyyy2 As String) As DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable Implements IRadarUTFService.GetDailyIncomeDistribution
+            Return Filtered(New DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable)
+        End Function
+
+        Public Function GetDataAfterCorpEvt(ByVal TBasis As Integer, ByVal UnitMultiply As Decimal, ByVal CorpEvtDate As Date, ByVal CorpEvtCode As String, ByVal RoundingOpt As Integer, ByVal RoundingDecPoint As String) As Object Implements IRadarUTFService.GetDataAfterCorpEvt
+            Return Nothing
+        End Function
+
+        Public Function GetDataByRSPNo(ByVal RSPNo As String) As DsProUTFFo.aaUTFRSPSdfDataTable Implements IRadarUTFService.GetDataByRSPNo
+            Return Filtered(New DsProUTFFo.aaUTFRSPSdfDataTable, "RSPNo", RSPNo)
+        End Function
+
+        Public Function GetDataByValueDateNStockCode(ByVal TranMode As String, ByVal ValueDate As Date, ByVal StockCode As String, ByVal Cycle As Integer, ByVal UTFProcessGrp As String, ByVal FundCode As String, ByVal FundCoID As String) As DsProUTFFo.sp_UTFGetOrderDetailsDataTable Implements IRadarUTFService.GetDataByValueDateNStockCode
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_UTFGetOrderDetailsDataTable, "ValueDate", ValueDate, "qStockCode", StockCode, "qCycle", Cycle, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetDefBankAccNo(ByVal Fund As String) As String Implements IRadarUTFService.GetDefBankAccNo
+            Return ""
+        End Function
+
+        Public Function EditOrReverseUTFTran(ByVal dt As DataTable, ByVal AccDate As Date, ByVal ActionType As Integer, ByVal ReturnUpFrontCharge As Boolean, ByRef msgCode As String, ByRef msgDesc As String) As Boolean Implements IRadarUTFService.EditOrReverseUTFTran
+            Save(dt)
+            msgCode = ""
+            msgDesc = ""
+            Return True
+        End Function
+
+        Public Function GetEditnReversalView(ByVal EStartDate As Date, ByVal EEndDate As Date, ByVal Fund As String, ByVal Stock As String, ByVal Agent As String, ByVal OrderCode As String, ByVal ceActionType As Integer) As DataTable Implements IRadarUTFService.GetEditnReversalView
+            Return Filtered(Table("FoUTFPositionTrn").Clone())
+        End Function
+
+        Public Function GetFoUTFLoadDataOrder(ByVal FundGrpCode As String) As DsProUTFFo.FoUTFLoaddataorderDataTable Implements IRadarUTFService.GetFoUTFLoadDataOrder
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.FoUTFLoaddataorderDataTable, "qFundGrpCode", FundGrpCode)
+        End Function
+
+        Public Function GetFoUTFPositionTrnForTranApproval(ByVal DtBizDate As Date) As DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable Implements IRadarUTFService.GetFoUTFPositionTrnForTranApproval
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable)
+        End Function
+
+        Public Function GetFOUTFSwitchTrnByUser() As DsProUTFFo.pFoUTFSwitchTrnDataTable Implements IRadarUTFService.GetFOUTFSwitchTrnByUser
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.pFoUTFSwitchTrnDataTable)
+        End Function
+
+        Public Function GetFOUTFTrnByBreachID(ByVal BreachID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByBreachID
+            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qBreachID", BreachID)
+        End Function
+
+        Public Function GetFOUTFTrnByGrpID(ByVal SwitchGrpID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByGrpID
+            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable)
+        End Function
+
+        Public Function GetFOUTFTrnByOrderID(ByVal OrderID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByOrderID
+            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qUTFOrderID", OrderID)
+        End Function
+
+        Public Function GetFOUTFTrnByTrnID(ByVal TrnID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByTrnID
+            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable)
+        End Function
+
+        Public Function GetIncomeDistEventByID(ByVal EventID As String) As DsProUTFFo.aaUTFIncomeDistEventDataTable Implements IRadarUTFService.GetIncomeDistEventByID
+            Return Filtered(New DsProUTFFo.aaUTFIncomeDistEventDataTable, "qEventID", EventID)
+        End Function
+
+        Public Function GetIncomeDistEventByExDate(ByVal ExDate As Date) As DsProUTFFo.aaUTFIncomeDistEventDataTable Implements IRadarUTFService.GetIncomeDistEventByExDate
+            Return FilteredBetween(New DsProUTFFo.aaUTFIncomeDistEventDataTable, "ExDate", ExDate, ExDate)
+        End Function
+
+        Public Function GetIncomeDistEventByStock(ByVal StockCode As String) As DsProUTFFo.aaUTFIncomeDistEventDataTable Implements IRadarUTFService.GetIncomeDistEventByStock
+            Return Filtered(New DsProUTFFo.aaUTFIncomeDistEventDataTable, "qStockCode", StockCode)
+        End Function
+
+        Public Sub UpdateIncomeDistEvent(ByVal objDt As DsProUTFFo.aaUTFIncomeDistEventDataTable) Implements IRadarUTFService.UpdateIncomeDistEvent
+            Save(objDt)
+        End Sub
+
+        Public Function GenerateIncomeDist(ByVal selectedEvents As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.GenerateIncomeDist
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function ResetIncomeDist(ByVal selectedEvents As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.ResetIncomeDist
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function GetIncomeDistMethodByFundByStock(ByVal FundCode As String, ByVal StockCode As String) As DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable Implements IRadarUTFService.GetIncomeDistMethodByFundByStock
+            Return Filtered(New DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable, "qFundCode", FundCode, "qStockCode", StockCode)
+        End Function
+
+        Public Sub GetIncomeDistUnitbyStock(ByVal StockCode As String, ByVal EntitlementDate As Date, ByVal arg2 As String, ByVal calcDistPerUnit As Decimal, ByRef Rate As Double, ByRef Units As Double, ByVal CashEPF As String, ByVal CompanyID As String) Implements IRadarUTFService.GetIncomeDistUnitbyStock
+        End Sub
+
+        Public Function GetNonSelectedScriptByRootScript(ByVal ProcessTypeID As String) As DsProUTFFo.BoUTFProcessSequenceSdfDataTable Implements IRadarUTFService.GetNonSelectedScriptByRootScript
+            Return Filtered(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProUTFFo.BoUTFProcessSequenceSdfDataTable Implements IRadarUTFService.GetProcessSequecebyRootScript
+            Return Filtered(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+        End Function
+
+        Public Function GetStockPriceView(ByVal ValueDate As Date, ByVal LastValueDate As Date, ByVal StockCodeI As String, ByVal FundHouse As String) As DsProUTFFo.sp_UTFGetStockPriceDataTable Implements IRadarUTFService.GetStockPriceView
+            Return FilteredFrom("BoUTFUnitPricesTrn", New DsProUTFFo.sp_UTFGetStockPriceDataTable, "ValueDate", ValueDate, "LastValueDate", LastValueDate)
+        End Function
+
+        Public Function GetUnitPricesTrnbyStockValuedate(ByVal StockCode As String, ByVal ValueDate As Date) As DsProUTFFo.BoUTFUnitPricesTrnDataTable Implements IRadarUTFService.GetUnitPricesTrnbyStockValuedate
+            Return Filtered(New DsProUTFFo.BoUTFUnitPricesTrnDataTable, "qStockCode", StockCode, "ValueDate", ValueDate)
+        End Function
+
+        Public Function GetUnitPricesTrnbyStockValuedateRange(ByVal StockCode As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal FundHouse As String) As DsProUTFFo.BoUTFUnitPricesTrnDataTable Implements IRadarUTFService.GetUnitPricesTrnbyStockValuedateRange
+            Return Filtered(New DsProUTFFo.BoUTFUnitPricesTrnDataTable, "qStockCode", StockCode)
+        End Function
+
+        Public Function GetUnitRounding(ByVal FundCode As String) As Integer Implements IRadarUTFService.GetUnitRounding
+            Dim rounding As String = Desc("UnitRounding", "aaAAAFundSdf", "qFundCode", FundCode)
+            Return If(IsNumeric(rounding), CInt(rounding), 4)
+        End Function
+
+        Public Function GetUnitTransferByGroupID(ByVal arg0 As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable Implements IRadarUTFService.GetUnitTransferByGroupID
+            Return Filtered(New DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable)
+        End Function
+
+        Public Function GetUTFCommisionChargesRate(ByVal DateTime As Date, ByVal Stockcode As String, ByVal Agentcode As String, ByVal FundCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Ovr As Boolean, ByVal calcUpfChargeRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable Implements IRadarUTFService.GetUTFCommisionChargesRate
+            Return Filtered(New DsProUTFFo.sp_GetCommisionChargesRateDataTable, "qStockCode", Stockcode, "qAgentCode", Agentcode, "qFundCode", FundCode)
+        End Function
+
+        Public Function GetUTFEditingByqTrnCode(ByVal Mode As String) As DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable Implements IRadarUTFService.GetUTFEditingByqTrnCode
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable)
+        End Function
+
+        Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarUTFService.GetUTFEntryView
+            Return Filtered(Table("FoUTFPositionTrn").Clone())
+        End Function
+
+        Public Function GetUTFEvtDeclareIDLookUp(ByVal EvtDeclareID As String) As DsProUTFFo.aaUTFCorporateEventDataTable Implements IRadarUTFService.GetUTFEvtDeclareIDLookUp
+            Return Filtered(New DsProUTFFo.aaUTFCorporateEventDataTable)
+        End Function
+
+        Public Function GetUTFFOListing(ByVal CPCode As String, ByVal AccType As String, ByVal TrnType As String, ByVal UploadedFlag As String) As DsProUTFFo.spUTFFoListingDataTable Implements IRadarUTFService.GetUTFFOListing
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFFoListingDataTable, "qCPCode", CPCode)
+        End Function
+
+        Public Function GetUTFMatchingData(ByVal StockCode As String, ByVal arg1 As String, ByVal ValueDate As Date, ByVal TranMode As String, ByVal AccountType As String, ByVal arg5 As String, ByVal arg6 As Boolean, ByVal calcFinalPrice As String, ByVal CPCode As String, ByVal TrnCode As String, ByVal OrderID As String, ByVal MatchSwitchPair As Boolean, ByVal StockCode_UI As String, ByVal arg13 As Boolean, ByVal calcFinalPrice_UI As String, ByVal ValueDate_UI As Date) As DsProUTFFo.spUTFMatchingProcessDataTable Implements IRadarUTFService.GetUTFMatchingData
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qTrnCode", TrnCode)
+        End Function
+
+        Public Function GetUTFMatchingDataEdit(ByVal TrnCode As String, ByVal arg1 As String, ByVal CPCode As String, ByVal StockCode As String, ByVal arg4 As Integer, ByVal arg5 As Integer, ByVal OrderID As String) As DsProUTFFo.spUTFMatchingProcessEditDataTable Implements IRadarUTFService.GetUTFMatchingDataEdit
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessEditDataTable, "qTrnCode", TrnCode, "qCPCode", CPCode, "qStockCode", StockCode)
+        End Function
+
+        Public Function GetUTFMatchingRetailData(ByVal StockCode As String, ByVal arg1 As Date, ByVal ValueDate As Date, ByVal TranMode As String, ByVal AccountType As String, ByVal arg5 As String, ByVal arg6 As Boolean, ByVal CalcRetailPrice As String, ByVal CPCode As String, ByVal TrnCode As String, ByVal OrderID As String, ByVal calcSumUnits As String, ByVal calcSumGrossProceed As String, ByVal calcSumUpfrontCharge As String, ByVal calcSumServiceFee As String, ByVal calcSumBankCharges As String, ByVal calcSumNetInvAmt As String, ByVal calcFinalPrice As String, ByVal CalcSumGSTAmount As String) As DsProUTFFo.spUTFMatchingProcessRetailDataTable Implements IRadarUTFService.GetUTFMatchingRetailData
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessRetailDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qTrnCode", TrnCode)
+        End Function
+
+        Public Function GetUTFOrderByFundHouseNTradeDt(ByVal TradeDate As Date, ByVal CPCode As String, ByVal BizDate As Date, ByVal StockCode As String, ByVal arg4 As Integer, ByVal FundCoID As String, ByVal arg6 As String, ByVal arg7 As String, ByVal UTFProcessGrpID As String) As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable Implements IRadarUTFService.GetUTFOrderByFundHouseNTradeDt
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, "TradeDate", TradeDate, "qCPCode", CPCode, "qStockCode", StockCode, "qUTFProcessGrpID", UTFProcessGrpID)
+        End Function
+
+        Public Function GetUTFProcessGrpByID(ByVal UTFProcessGrp As String) As DsProUTFFo.BoUTFProcessGrpSdfDataTable Implements IRadarUTFService.GetUTFProcessGrpByID
+            Return Filtered(New DsProUTFFo.BoUTFProcessGrpSdfDataTable)
+        End Function
+
+        Public Function getUTFSecurity(ByVal StockCode As String) As DsProUTFFo.aaUTFSecurityPdfDataTable Implements IRadarUTFService.getUTFSecurity
+            Return Filtered(New DsProUTFFo.aaUTFSecurityPdfDataTable, "qStockCode", StockCode)
+        End Function
+
+        Public Function getUTFSecurityByStockCodeFundHouse(ByVal StockCodeI As String, ByVal FundHouse As String) As DsProUTFFo.aaUTFSecurityPdfDataTable Implements IRadarUTFService.getUTFSecurityByStockCodeFundHouse
+            Return Filtered(New DsProUTFFo.aaUTFSecurityPdfDataTable)
+        End Function
+
+        Public Function GetUTFSetProcessAccDate(ByVal AccDate As Date, ByVal GetBoBizDate As Date, ByVal qFundCode As String) As DsProUTFFo.fn_UTFSetProcessAccDateDataTable Implements IRadarUTFService.GetUTFSetProcessAccDate
+            Return Filtered(New DsProUTFFo.fn_UTFSetProcessAccDateDataTable, "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetUTFSettDate(ByVal FundCode As String, ByVal AgentCode As String, ByVal TrnCode As String, ByVal ValueDate As Date, ByVal arg4 As Integer) As Date Implements IRadarUTFService.GetUTFSettDate
+            Return ValueDate
+        End Function
+
+        Public Function PriceUpload(ByVal FundHouse As String, ByVal Mode As String, ByVal Price As DataTable) As String Implements IRadarUTFService.PriceUpload
+            Price.TableName = "BoUTFUnitPricesTrn"
+            Return Save(Price) & " price(s) uploaded."
+        End Function
+
+        Public Function ProcessRSPUploadBatch(ByVal Uploaded As DataTable, ByVal rawUploadFileDt As DataTable, ByVal BizDate As Date, ByVal g_dtDefaultDate As Date) As Boolean Implements IRadarUTFService.ProcessRSPUploadBatch
+            Save(Uploaded)
+            Save(rawUploadFileDt)
+            Return True
+        End Function
+
+        Public Function SaveDailyIncomeDist(ByVal WorkByUser As DataTable, ByVal DailyExDateFrom As Date, ByVal DailyExDateTo As Date, ByVal DailyReinvestDate As Date, ByVal NO As String, ByRef Msg As String) As Boolean Implements IRadarUTFService.SaveDailyIncomeDist
+            Save(WorkByUser)
+            Msg = ""
+            Return True
+        End Function
+
+        Public Function SaveManualIncomeDist(ByVal DTManualIncDist As DataTable, ByVal ManualEventID As String, ByRef AppMsg As String) As Boolean Implements IRadarUTFService.SaveManualIncomeDist
+            Save(DTManualIncDist)
+            AppMsg = ""
+            Return True
+        End Function
+
+        Public Function SaveUTFEntry(ByVal ReturnValue As DataTable, ByRef r_sErrMsg As String) As Boolean Implements IRadarUTFService.SaveUTFEntry
+            Save(ReturnValue)
+            r_sErrMsg = ""
+            Return True
+        End Function
+
+        Public Function SaveUTFFoTrn(ByVal dt As DsProUTFFo.FoUTFPositionTrnDataTable, ByVal OrderIDText As String) As Boolean Implements IRadarUTFService.SaveUTFFoTrn
+            Dim orderID As String = If(String.IsNullOrEmpty(OrderIDText), NextNo("UO"), OrderIDText)
+            For Each row As DataRow In dt.Select("", "", DataViewRowState.Added)
+                If IsDBNull(row("qUTFTrnID")) Then row("qUTFTrnID") = NextNo("UT")
+                If IsDBNull(row("qUTFOrderID")) Then row("qUTFOrderID") = orderID
+            Next
+            Save(dt)
+            Return True
+        End Function
+
+        Public Function SaveUTFMatchingRetailTrn(ByVal Saving_DT As DsProUTFFo.spUTFMatchingProcessRetailDataTable, ByVal CASH As String, ByVal ValueDate As Date, ByVal SettleDate As Date, ByVal SettleGroup As String, ByRef psMsg As String) As Boolean Implements IRadarUTFService.SaveUTFMatchingRetailTrn
+            Save(Saving_DT)
+            psMsg = ""
+            Return True
+        End Function
+
+        Public Sub SaveUTFMatchingTrn(ByVal Data As DsProUTFFo.spUTFMatchingProcessDataTable, ByVal CASH As String, ByVal ValueDate As Date, ByVal SettleDate As Date, ByVal SettleGroup As String) Implements IRadarUTFService.SaveUTFMatchingTrn
+            Save(Data)
+        End Sub
+
+        Public Sub SaveUTFMatchingTrnEdit(ByVal Selected As DsProUTFFo.spUTFMatchingProcessEditDataTable, ByVal CASH As String, ByVal ValueDate As Date, ByVal SettleDate As Date, ByVal SettleGroup As String) Implements IRadarUTFService.SaveUTFMatchingTrnEdit
+            Save(Selected)
+        End Sub
+
+        Public Sub SaveUTFSwitchTrn(ByVal DTFundSwitch As DataTable) Implements IRadarUTFService.SaveUTFSwitchTrn
+            Save(DTFundSwitch)
+        End Sub
+
+        Public Function SimulateIncomeDistribution(ByVal arg0 As String, ByVal StockCode As String, ByVal EntitlementDate As Date, ByVal ReinvestDate As Date, ByVal GrossDistPerUnit As Decimal, ByVal TotalUnits As Decimal, ByVal NewUnitPrice As Decimal, ByVal Status As String, ByVal TotDE As Decimal, ByVal TotTaxableInc As Decimal, ByVal TotLocTax As Decimal, ByVal TotForTax As Decimal, ByVal TotNonAllowExp As Decimal, ByVal TotNonTaxableInc As Decimal, ByVal WTHTaxRate As Decimal, ByVal WTHUnit As Decimal, ByVal CashEPF As String, ByVal CompanyID As String) As DsProUTFFo.spSimulateIncomeDistributionDataTable Implements IRadarUTFService.SimulateIncomeDistribution
+            Return Filtered(New DsProUTFFo.spSimulateIncomeDistributionDataTable, "qStockCode", StockCode, "NewUnitPrice", NewUnitPrice, "qCompanyID", CompanyID)
+        End Function
+
+        Public Function TransferUTFCorpEvt(ByVal After As DataTable, ByVal TranCode As String, ByVal Stock As String, ByVal ExDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal MemoEditRemarks As String, ByVal TBasis As Integer, ByVal EvtID As String, ByVal ratio As Decimal, ByVal CalcPrice As String, ByRef ErrMsg As String) As Integer Implements IRadarUTFService.TransferUTFCorpEvt
+            Save(After)
+            ErrMsg = ""
+            Return 0
+        End Function
+
+        Public Sub UpdateaaUTFAttributeSdf(ByVal objUTFAttributeSDFDT As DsProUTFFo.aaUTFAttributeSdfDataTable) Implements IRadarUTFService.UpdateaaUTFAttributeSdf
+            Save(objUTFAttributeSDFDT)
+        End Sub
+
+        Public Sub UpdateBoUTFUnitPrices(ByVal DTBOUnitPricesTrn As DsProUTFFo.BoUTFUnitPricesTrnDataTable) Implements IRadarUTFService.UpdateBoUTFUnitPrices
+            Save(DTBOUnitPricesTrn)
+        End Sub
+
+        Public Sub UpdateFoUTFPositionTrn(ByVal UTFData As DsProUTFFo.FoUTFPositionTrnDataTable) Implements IRadarUTFService.UpdateFoUTFPositionTrn
+            Save(UTFData)
+        End Sub
+
+        Public Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal arg1 As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UpdateFoUTFPositionTrnOrderIDByTrnID
+            Save(selectedUTFOrders)
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal arg0 As String, ByVal qUTFTrnID As String) Implements IRadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID
+        End Sub
+
+        Public Sub UpdateIncomeDistMethodSdf(ByVal objDt As DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable) Implements IRadarUTFService.UpdateIncomeDistMethodSdf
+            Save(objDt)
+        End Sub
+
+        Public Function UpdateInterSwitch(ByVal Data As DataTable, ByVal rgMode As Integer, ByRef Msg As String) As Boolean Implements IRadarUTFService.UpdateInterSwitch
+            Save(Data)
+            Msg = ""
+            Return True
+        End Function
+
+        Public Function UpdateProcessSequenceSdf(ByVal DTS As DsProUTFFo.BoUTFProcessSequenceSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements IRadarUTFService.UpdateProcessSequenceSdf
+            Save(DTS)
+            Return True
+        End Function
+
+        Public Sub UpdateRSPSdf(ByVal DTRSPList As DsProUTFFo.aaUTFRSPSdfDataTable) Implements IRadarUTFService.UpdateRSPSdf
+            Save(DTRSPList)
+        End Sub
+
+        Public Function UpdateUTFCorpEvt(ByVal aUTFCorporateEventDataTable As DsProUTFFo.aaUTFCorporateEventDataTable, ByVal NewRec As Boolean) As String Implements IRadarUTFService.UpdateUTFCorpEvt
+            Save(aUTFCorporateEventDataTable)
+            Return ""
+        End Function
+
+        Public Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal arg1 As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date) Implements IRadarUTFService.UpdateUTFProcessGrpData
+        End Sub
+
+        Public Function UploadCRCNToOP(ByVal DT As DsProUTFFo.pGetCrCnSumbyValueDateDataTable, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UploadCRCNToOP
+            Save(DT)
+            ErrMsg = ""
+            Return True
+        End Function
+
+        Public Function UploadIMERFile(ByVal dt As DataTable, ByVal U_ID As String) As Integer Implements IRadarUTFService.UploadIMERFile
+            Return Save(dt)
+        End Function
+
+        Public Function UTFBatchProcess(ByVal UTFProcessGrp As String, ByVal qScriptID As String, ByRef Message As String, ByRef LogID As String, ByRef RtnWarningScript As String, ByRef RtnWarning As String) As Boolean Implements IRadarUTFService.UTFBatchProcess
+            Message = ""
+            LogID = ""
+            RtnWarningScript = ""
+            RtnWarning = ""
+            Return True
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,286 @@
+' Stand-in for the application server's UnitPricingService: answers from the in-memory store.
+Imports FendarenServiceRef.RS_UnitPricing
+
+Namespace Services
+
+    Partial Public Class UnitPricingService
+        Implements IUnitPricingService
+
+        Public Sub AddMultiClass(ByVal qFundCode As String, ByVal BaseFundCode As String) Implements IUnitPricingService.AddMultiClass
+            Upsert("BoAAAUPricingMultiClassSdf", 2, "qFundCode", qFundCode, "BaseFundCode", BaseFundCode, "KeyInDate", Now)
+        End Sub
+
+        Public Sub AddUnitPricingInput(ByVal dt As DsProGenUp.BoAAAUPricingInputTrnDataTable) Implements IUnitPricingService.AddUnitPricingInput
+            Save(dt)
+        End Sub
+
+        Public Sub ChangeUnitPricingValDate(ByVal qFundCode As String, ByVal ValDate As Date, ByVal NewValDate As Date) Implements IUnitPricingService.ChangeUnitPricingValDate
+            Upsert("BoAAAUPricingTrn", 2, "qFundCode", qFundCode, "qValDate", ValDate.Date, "qValDate", NewValDate.Date)
+        End Sub
+
+        Public Function CheckUPGenFlagForTA(ByVal ProcessDate As Date, ByVal UTFProcessGrp As String) As Boolean Implements IUnitPricingService.CheckUPGenFlagForTA
+            Return CountRows("BoAAAUPricingTrn", "qValDate", ProcessDate.Date, "CloseFlag", "Y") > 0
+        End Function
+
+        Public Function CreateMCCurUPTrn(ByVal qFundCode As String, ByVal ValDate As Date, ByVal MultiClassFund As String, ByVal UnitRatio As String, ByRef Status As String, ByRef Message As String) As Boolean Implements IUnitPricingService.CreateMCCurUPTrn
+            Upsert("BoAAAUPricingTrn", 2, "qFundCode", MultiClassFund, "qValDate", ValDate.Date, "RefFundCode", qFundCode, "UnitRatio", Val(UnitRatio), "CloseFlag", "N")
+            Status = "S"
+            Message = ""
+            Return True
+        End Function
+
+        Public Function CreatePaymentJournal(ByVal qFundCode As String, ByVal ValDate As Date, ByVal MngFee As Double, ByVal MngRebate As Double, ByVal TrusteeFee As Double, ByVal Taxation As Double, ByVal AuditorFee As Double, ByVal CustodianFee As Double, ByVal BrokerageFee As Double, ByVal DistriInc As Double, ByVal BankCharges As Double, ByVal CDSTransfer As Double, ByVal OthCharges1 As Double, ByVal OthCharges2 As Double, ByVal LicenseFee As Double, ByVal GSTMngFee As Double, ByVal GSTTrusteeFee As Double, ByVal GSTAuditorFee As Double, ByVal GSTCustFee As Double, ByVal GSTBroFee As Double, ByVal GSTBankCharges As Double, ByVal GSTOtherCharges1 As Double, ByVal GSTOtherCharges2 As Double, ByVal GSTLicenseFee As Double, ByVal UTFlag As Integer, ByRef JournalID As String, ByVal PerformanceFee As Double, ByVal GSTPerformanceFee As Double, ByVal Currency As String, ByVal OthCharges3 As Double, ByVal AUMCharges1 As Double, ByVal AUMCharges2 As Double, ByVal GSTOtherCharges3 As Double, ByVal GSTAUMCharges1 As Double, ByVal GSTAUMCharges2 As Double) As Boolean Implements IUnitPricingService.CreatePaymentJournal
+            Dim total As Double = MngFee + MngRebate + TrusteeFee + Taxation + AuditorFee + CustodianFee + BrokerageFee + DistriInc + BankCharges + CDSTransfer + OthCharges1 + OthCharges2 + OthCharges3 + LicenseFee + PerformanceFee + AUMCharges1 + AUMCharges2 + GSTMngFee + GSTTrusteeFee + GSTAuditorFee + GSTCustFee + GSTBroFee + GSTBankCharges + GSTOtherCharges1 + GSTOtherCharges2 + GSTOtherCharges3 + GSTLicenseFee + GSTPerformanceFee + GSTAUMCharges1 + GSTAUMCharges2
+            JournalID = ""
+            If total = 0 Then Return True
+            JournalID = NextNo("JV")
+            Insert("BoAAAManualJournalTrn", "GLKey", NextNo("MAN"), "JournalID", JournalID, "GLCode", "500000", "qFundCode", qFundCode, "qCurrencyCode", Currency, "AccDate", ValDate.Date, "Description", "Unit pricing payment", "Amount", -total, "UnitPricingFlag", 500, "ApprovalStatus", "P", "KeyInDate", Now)
+            Return True
+        End Function
+
+        Public Function DeleteMCCurUPTrn(ByVal MultiClassFund As String, ByVal ValDate As Date, ByRef Status As String, ByRef Message As String) As Boolean Implements IUnitPricingService.DeleteMCCurUPTrn
+            Status = "S"
+            Message = If(Delete("BoAAAUPricingTrn", "qFundCode", MultiClassFund, "qValDate", ValDate.Date) > 0, "", "No unit pricing record of " & MultiClassFund & ".")
+            Return True
+        End Function
+
+        Public Function DeleteMCSDFByBaseFund(ByVal BaseFundCode As String) As Boolean Implements IUnitPricingService.DeleteMCSDFByBaseFund
+            Delete("BoAAAUPricingMultiClassSdf", "BaseFundCode", BaseFundCode)
+            Return True
+        End Function
+
+        Public Function DeleteMCSDFByMultiClassFund(ByVal qFundCode As String) As Boolean Implements IUnitPricingService.DeleteMCSDFByMultiClassFund
+            Delete("BoAAAUPricingMultiClassSdf", "qFundCode", qFundCode)
+            Return True
+        End Function
+
+        Public Function DeleteMultipleOpenStateUnitPricing() As Boolean Implements IUnitPricingService.DeleteMultipleOpenStateUnitPricing
+            Delete("BoAAAUPricingTrn", "CloseFlag", "N")
+            Return True
+        End Function
+
+        Public Function GetDailyTBByRptGrp2(ByVal qFundCode As String, ByVal ValDate As Date, ByVal RptGrp As String) As DataTable Implements IUnitPricingService.GetDailyTBByRptGrp2
+            Return PlainRows("BoAAADailyTrialBalanceMst", "qFundCode", qFundCode, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetFeeFormula(ByVal qFundCode As String, ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingTrnDataTable Implements IUnitPricingService.GetFeeFormula
+            Return Filtered(New DsProGenUp.BoAAAUPricingTrnDataTable, "qFundCode", qFundCode, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetFundIncomeDistEventByEventID(ByVal qEventID As String) As DsProGenUp.aaAAAFundIncomeDistEventDataTable Implements IUnitPricingService.GetFundIncomeDistEventByEventID
+            Return Filtered(New DsProGenUp.aaAAAFundIncomeDistEventDataTable, "qEventID", qEventID)
+        End Function
+
+        Public Function GetFundIncomeDistEventByExDate(ByVal ExDate As Date) As DsProGenUp.aaAAAFundIncomeDistEventDataTable Implements IUnitPricingService.GetFundIncomeDistEventByExDate
+            Return Filtered(New DsProGenUp.aaAAAFundIncomeDistEventDataTable, "ExDate", ExDate.Date)
+        End Function
+
+        Public Function GetMCCurUPTrn(ByVal qFundCode As String, ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingTrnDataTable Implements IUnitPricingService.GetMCCurUPTrn
+            Return WideRows(New DsProGenUp.BoAAAUPricingTrnDataTable, "RefFundCode", qFundCode, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetMCSDFByBaseFund(ByVal BaseFundCode As String, ByVal qFundCode As String) As DsProGenUp.BoAAAUPricingMultiClassSdfDataTable Implements IUnitPricingService.GetMCSDFByBaseFund
+            Return Filtered(New DsProGenUp.BoAAAUPricingMultiClassSdfDataTable, "BaseFundCode", BaseFundCode, "qFundCode", AllOr(qFundCode))
+        End Function
+
+        Public Function GetMCSDFByFundNBaseFund(ByVal qFundCode As String, ByVal BaseFundCode As String) As DsProGenUp.BoAAAUPricingMultiClassSdfDataTable Implements IUnitPricingService.GetMCSDFByFundNBaseFund
+            Return Filtered(New DsProGenUp.BoAAAUPricingMultiClassSdfDataTable, "qFundCode", qFundCode, "BaseFundCode", BaseFundCode)
+        End Function
+
+        Public Function GetMCSDFByMultiClassFund(ByVal qFundCode As String, ByVal BaseFundCode As String) As DsProGenUp.BoAAAUPricingMultiClassSdfDataTable Implements IUnitPricingService.GetMCSDFByMultiClassFund
+            Return Filtered(New DsProGenUp.BoAAAUPricingMultiClassSdfDataTable, "qFundCode", qFundCode, "BaseFundCode", AllOr(BaseFundCode))
+        End Function
+
+        Public Function GetMultiClassFundMCRSum(ByVal qFundCode As String, ByVal ValDate As Date) As DsProGenUp.pBoAAAUPricingTrnGetMCRSumDataTable Implements IUnitPricingService.GetMultiClassFundMCRSum
+            Return WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnGetMCRSumDataTable, "RefFundCode", qFundCode, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetMultiClassUnitPricingTrn(ByVal Currency As String, ByVal CloseFlagList As String, ByVal IsCompany As Boolean, ByVal ValDate As Date, ByVal Cycle As Integer, ByVal Foreign As String, ByVal LastPrice As Integer, ByVal FromMethod As Integer, ByVal ToMethod As Integer) As DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable Implements IUnitPricingService.GetMultiClassUnitPricingTrn
+            Return WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable, "qValDate", ValDate.Date, "qCurrencyCode", AllOr(Currency), "UPMethod", 4)
+        End Function
+
+        Public Function GetMultipleOpenStateUnitPricingList(ByVal IsLastPrice As Boolean) As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable Implements IUnitPricingService.GetMultipleOpenStateUnitPricingList
+            Return FilteredFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable, "CloseFlag", "N")
+        End Function
+
+        Public Function GetRebateList(ByVal qFundCode As String, ByVal ValDate As Date) As DataTable Implements IUnitPricingService.GetRebateList
+            Return PlainRows("BoAAAUPricingRebateTrn", "qFundCode", qFundCode, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetSettlementTrnByFundNDate(ByVal qFundCode As String, ByVal SettleDate As String, ByVal SelectType As Integer) As DsProGenUp.spChangeSettlementDateDataTable Implements IUnitPricingService.GetSettlementTrnByFundNDate
+            Return WideFrom("BoAAAUPricingInputTrn", New DsProGenUp.spChangeSettlementDateDataTable, "qFundCode", AllOr(qFundCode), "SettleDate", If(IsDate(SettleDate), CDate(SettleDate).Date, Nothing))
+        End Function
+
+        Public Sub GetSpecialRebateCalculator(ByVal qFundCode As String, ByVal ValDate As String, ByVal Ovr As String, ByRef FeeRebateAccrFC As Double, ByRef FeeRebateAccrSC As Double, ByRef TodayRebateFC As Double, ByRef TodayRebateSC As Double, ByRef MngFeeRebateCFFC As Double, ByRef MngFeeRebateCFSC As Double, ByRef TExchgRate As Double, ByRef LExchgRate As Double) Implements IUnitPricingService.GetSpecialRebateCalculator
+            Dim rate As String = Desc("ExchgRate", "BoAAAUPricingTrn", "qFundCode", qFundCode)
+            TExchgRate = If(rate = "", 1, Val(rate))
+            LExchgRate = TExchgRate
+        End Sub
+
+        Public Function GetUnitPriceCheckByDate(ByVal ValDate As String) As DsProGenUp.sp_UnitPriceCheckDataTable Implements IUnitPricingService.GetUnitPriceCheckByDate
+            Return FilteredFrom("BoAAAUPricingTrn", New DsProGenUp.sp_UnitPriceCheckDataTable, "qValDate", If(IsDate(ValDate), CDate(ValDate).Date, Nothing))
+        End Function
+
+        Public Function GetUnitPricingByFundCodeByCloseFlagN(ByVal qFundCode As String) As DsProGenUp.BoAAAUPricingTrnDataTable Implements IUnitPricingService.GetUnitPricingByFundCodeByCloseFlagN
+            Return Filtered(New DsProGenUp.BoAAAUPricingTrnDataTable, "qFundCode", qFundCode, "CloseFlag", "N")
+        End Function
+
+        Public Function GetUnitPricingCFDetail(ByVal ValDate As Date, ByVal qFundCode As String, ByVal GLFilter As String, ByVal AllGL As Boolean) As DataTable Implements IUnitPricingService.GetUnitPricingCFDetail
+            Return PlainRows("BoAAAManualJournalTrn", "qFundCode", qFundCode, "AccDate", ValDate.Date)
+        End Function
+
+        Public Function GetUnitPricingFundByDate(ByVal ValDate As Date, ByVal Currency As String, ByVal Cycle As Integer, ByVal CloseFlagList As String, ByVal LastPrice As Integer, ByVal Foreign As String, ByVal UTFlag As String) As DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable Implements IUnitPricingService.GetUnitPricingFundByDate
+            Return WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable, "qValDate", ValDate.Date, "qCurrencyCode", AllOr(Currency))
+        End Function
+
+        Public Function GetUnitPricingInputTrnByDate(ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingInputTrnDataTable Implements IUnitPricingService.GetUnitPricingInputTrnByDate
+            Return Filtered(New DsProGenUp.BoAAAUPricingInputTrnDataTable, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetUnitPricingInputTrnByFundValNSettleDate(ByVal qFundCode As String, ByVal ValDate As Date, ByVal SettleDate As Date) As DsProGenUp.BoAAAUPricingInputTrnDataTable Implements IUnitPricingService.GetUnitPricingInputTrnByFundValNSettleDate
+            Return Filtered(New DsProGenUp.BoAAAUPricingInputTrnDataTable, "qFundCode", qFundCode, "qValDate", ValDate.Date, "SettleDate", SettleDate.Date)
+        End Function
+
+        Public Function GetUnitPricingInputTrnLimitByFundByDate(ByVal ValDate As Date, ByVal qFundCode As String) As DsProGenUp.BoAAAUPricingInputTrnLimitDataTable Implements IUnitPricingService.GetUnitPricingInputTrnLimitByFundByDate
+            Return Filtered(New DsProGenUp.BoAAAUPricingInputTrnLimitDataTable, "qValDate", ValDate.Date, "qFundCode", AllOr(qFundCode))
+        End Function
+
+        Public Function GetUnitPricingInvDetail(ByVal ValDate As Date, ByVal qFundCode As String, ByVal AssetClass As String) As DataTable Implements IUnitPricingService.GetUnitPricingInvDetail
+            Return PlainRows("BoAAAPositionMstHst", "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetUnitPricingInvDetailMC(ByVal ValDate As Date, ByVal qFundCode As String, ByVal AssetClass As String, ByVal BaseFundCurrency As String, ByVal MultiClassFund As String) As DataTable Implements IUnitPricingService.GetUnitPricingInvDetailMC
+            Return PlainRows("BoAAAPositionMstHst", "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetUnitPricingMCCFDetail(ByVal ValDate As Date, ByVal qFundCode As String, ByVal GLFilter As String, ByVal AllGL As Boolean, ByVal MultiClassFund As String) As DataTable Implements IUnitPricingService.GetUnitPricingMCCFDetail
+            Return PlainRows("BoAAAManualJournalTrn", "qFundCode", qFundCode, "AccDate", ValDate.Date)
+        End Function
+
+        Public Function GetUnitPricingTrnByCompanyByState(ByVal qFundCode As String, ByVal CloseFlag As String, ByVal IsCompany As Boolean, ByVal ValDate As Date, ByVal Cycle As Integer, ByVal Foreign As String, ByVal StateList As String, ByVal UTFlag As String) As DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable Implements IUnitPricingService.GetUnitPricingTrnByCompanyByState
+            Return WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable, "qFundCode", AllOr(qFundCode), "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetUnitPricingTrnByDateByFund(ByVal qFundCode As String, ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingTrnDataTable Implements IUnitPricingService.GetUnitPricingTrnByDateByFund
+            Return WideRows(New DsProGenUp.BoAAAUPricingTrnDataTable, "qFundCode", qFundCode, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetUnitPricingtrnByDateNFile(ByVal ValDate As Date, ByVal FileType As String) As DsProGenUp.sp_RptUPricingTrnSelectByDateDataTable Implements IUnitPricingService.GetUnitPricingtrnByDateNFile
+            Return FilteredFrom("BoAAAUPricingTrn", New DsProGenUp.sp_RptUPricingTrnSelectByDateDataTable, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetUnitPricingTrnByValDateWithFund(ByVal ValDate As Date) As DsProGenUp.spRptPriceStandeeDataTable Implements IUnitPricingService.GetUnitPricingTrnByValDateWithFund
+            Return FilteredFrom("BoAAAUPricingTrn", New DsProGenUp.spRptPriceStandeeDataTable, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetUnSettleByFundCode(ByVal ValDate As Date, ByVal qFundCode As String) As DataTable Implements IUnitPricingService.GetUnSettleByFundCode
+            Return PlainRows("pv_BoAAAPositionTrnSelectUnSettleTrn", "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetUPFundPrices(ByVal qFundCode As String) As DsProGenUp.pBoAAAUPricingTrnGetFundPricesDataTable Implements IUnitPricingService.GetUPFundPrices
+            Return FilteredFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnGetFundPricesDataTable, "qFundCode", qFundCode)
+        End Function
+
+        Public Function GetUPJournalSdfByJournalGrp(ByVal JournalGrp As String) As DsProGenUp.BoAAAUPricingJournalSdfDataTable Implements IUnitPricingService.GetUPJournalSdfByJournalGrp
+            Return Filtered(New DsProGenUp.BoAAAUPricingJournalSdfDataTable, "JournalGrp", JournalGrp)
+        End Function
+
+        Public Function GetUPricingTrnExtByDateByFund(ByVal qFundCode As String, ByVal ValDate As Date) As DataTable Implements IUnitPricingService.GetUPricingTrnExtByDateByFund
+            Return PlainRows("BoAAAUPricingTrnExt", "qFundCode", qFundCode, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetUPSwitchTrn(ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingSwitchTrnDataTable Implements IUnitPricingService.GetUPSwitchTrn
+            Return Filtered(New DsProGenUp.BoAAAUPricingSwitchTrnDataTable, "qValDate", ValDate.Date)
+        End Function
+
+        Public Function GetUPSwithcTrnByFundNDate(ByVal ValDate As Date, ByVal FundFrom As String, ByVal FundTo As String, ByVal RefFundCode As String) As DsProGenUp.BoAAAUPricingSwitchTrnDataTable Implements IUnitPricingService.GetUPSwithcTrnByFundNDate
+            Return Filtered(New DsProGenUp.BoAAAUPricingSwitchTrnDataTable, "qValDate", ValDate.Date, "FundFrom", FundFrom, "FundTo", FundTo, "RefFundCode", AllOr(RefFundCode))
+        End Function
+
+        Public Function ProcessUnitPricing(ByVal qFundCode As String, ByVal ValDate As String, ByRef ErrCode As String, ByRef ErrMessage As String, ByVal IsGenerate As Boolean, ByVal Flag As Boolean) As Boolean Implements IUnitPricingService.ProcessUnitPricing
+            Dim funds As String() = If(qFundCode, "").Split(","c)
+            Dim dates As String() = If(ValDate, "").Split(","c)
+            For i As Integer = 0 To funds.Length - 1
+                If funds(i).Trim() <> "" AndAlso i < dates.Length AndAlso IsDate(dates(i)) Then Upsert("BoAAAUPricingTrn", 2, "qFundCode", funds(i).Trim(), "qValDate", CDate(dates(i)).Date, "CloseFlag", "T")
+            Next
+            ErrCode = ""
+            ErrMessage = ""
+            Return True
+        End Function
+
+        Public Sub ReOpenUnitPricing(ByVal ValDateList As String, ByVal FundList As String, ByRef ErrorCode As String) Implements IUnitPricingService.ReOpenUnitPricing
+            Dim funds As String() = If(FundList, "").Split(","c)
+            Dim dates As String() = If(ValDateList, "").Split(","c)
+            For i As Integer = 0 To funds.Length - 1
+                If funds(i).Trim() <> "" AndAlso i < dates.Length AndAlso IsDate(dates(i)) Then Upsert("BoAAAUPricingTrn", 2, "qFundCode", funds(i).Trim(), "qValDate", CDate(dates(i)).Date, "CloseFlag", "N")
+            Next
+            ErrorCode = ""
+        End Sub
+
+        Public Function UPChangeSettleDate(ByVal dt As DsProGenUp.spChangeSettlementDateDataTable, ByVal Settled As Boolean, ByVal Checked As Boolean, ByVal SettleDate As Date) As Boolean Implements IUnitPricingService.UPChangeSettleDate
+            For Each row As DsProGenUp.spChangeSettlementDateRow In dt
+                If Not dt.Columns.Contains("Select") OrElse row("Select") IsNot DBNull.Value AndAlso CBool(row("Select")) Then Upsert("BoAAAUPricingInputTrn", 3, "qFundCode", row.qFundCode, "qValDate", row.qValDate, "SettleDate", row.SettleDate, "SettleDate", SettleDate.Date)
+            Next
+            Return True
+        End Function
+
+        Public Sub UpdateBoAAAUPricingInputTrn(ByVal dt As DsProGenUp.BoAAAUPricingInputTrnDataTable) Implements IUnitPricingService.UpdateBoAAAUPricingInputTrn
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateBoAAAUPricingInputTrnLimit(ByVal dt As DsProGenUp.BoAAAUPricingInputTrnLimitDataTable) Implements IUnitPricingService.UpdateBoAAAUPricingInputTrnLimit
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateFeeFormula(ByVal qFundCode As String, ByVal ValDate As Date, ByVal MngFeeRate As String, ByVal TrusteeFeeRate As String, ByVal CustodianFeeRate As String, ByVal BrokerageFeeRate As String, ByVal OthCharges1Rate As String, ByVal LicenseFeeRate As String, ByVal AUMCharges1Rate As String, ByVal AUMCharges2Rate As String) Implements IUnitPricingService.UpdateFeeFormula
+            Upsert("BoAAAUPricingTrn", 2, "qFundCode", qFundCode, "qValDate", ValDate.Date, "MngFeeRate", Val(MngFeeRate), "TrusteeFeeRate", Val(TrusteeFeeRate), "CustodianFeeRate", Val(CustodianFeeRate), "BrokerageFeeRate", Val(BrokerageFeeRate), "OthCharges1Rate", Val(OthCharges1Rate), "LicenseFeeRate", Val(LicenseFeeRate), "AUMCharges1Rate", Val(AUMCharges1Rate), "AUMCharges2Rate", Val(AUMCharges2Rate))
+        End Sub
+
+        Public Sub UpdateFundIncomeDistEvent(ByVal dt As DsProGenUp.aaAAAFundIncomeDistEventDataTable) Implements IUnitPricingService.UpdateFundIncomeDistEvent
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateMultiClassCALSAVO(ByVal dt As DsProGenUp.BoAAAUPricingMultiClassSdfDataTable) Implements IUnitPricingService.UpdateMultiClassCALSAVO
+            Save(dt)
+        End Sub
+
+        Public Function UpdateUnitPricingInputTrn(ByVal dt As DsProGenUp.BoAAAUPricingInputTrnDataTable) As String Implements IUnitPricingService.UpdateUnitPricingInputTrn
+            Return Save(dt) & " unit pricing input row(s) saved."
+        End Function
+
+        Public Function UpdateUnitPricingInputTrnLimit(ByVal dt As DsProGenUp.BoAAAUPricingInputTrnLimitDataTable) As String Implements IUnitPricingService.UpdateUnitPricingInputTrnLimit
+            Return Save(dt) & " unit pricing input limit row(s) saved."
+        End Function
+
+        Public Sub UpdateUnitPricingSwtichTrn(ByVal dt As DsProGenUp.BoAAAUPricingSwitchTrnDataTable) Implements IUnitPricingService.UpdateUnitPricingSwtichTrn
+            Save(dt)
+        End Sub
+
+        Public Sub UpdateUnitPricingTrnByDateByFundDynamic(ByVal FieldName As String, ByVal Value As String, ByVal qFundCode As String, ByVal ValDate As Date, ByVal IsNumeric As Boolean, ByVal Condition As String) Implements IUnitPricingService.UpdateUnitPricingTrnByDateByFundDynamic
+            Upsert("BoAAAUPricingTrn", 2, "qFundCode", qFundCode, "qValDate", ValDate.Date, FieldName, If(IsNumeric, CObj(Val(Value)), Value))
+        End Sub
+
+        Public Function UpdateUPJournal(ByVal dt As DsProGenUp.BoAAAUPricingJournalSdfDataTable) As Boolean Implements IUnitPricingService.UpdateUPJournal
+            Save(dt)
+            Return True
+        End Function
+
+        Public Function UpdateUPricingSwitchTrn(ByVal dt As DsProGenUp.BoAAAUPricingSwitchTrnDataTable) As Boolean Implements IUnitPricingService.UpdateUPricingSwitchTrn
+            Save(dt)
+            Return True
+        End Function
+
+        Public Function UpdDormantUnitPricing(ByVal ValDate As Date, ByVal qFundCode As String, ByVal BuyPrice As Double, ByVal NAV As Double, ByVal LastPrice As Double, ByVal TotalUnits As Double, ByVal DistriStatus As String, ByRef ErrLog As String, ByRef ErrMessage As String) As Boolean Implements IUnitPricingService.UpdDormantUnitPricing
+            Upsert("BoAAAUPricingTrn", 2, "qFundCode", qFundCode, "qValDate", ValDate.Date, "BuyPrice", BuyPrice, "SellPrice", BuyPrice, "NAV", NAV, "ValPriceBF", LastPrice, "TotalUnits", TotalUnits, "DistriStatus", DistriStatus, "CloseFlag", "D")
+            ErrLog = ""
+            ErrMessage = ""
+            Return True
+        End Function
+
+        Public Function UPSeniorManager() As String Implements IUnitPricingService.UPSeniorManager
+            Return Setting("UPSeniorManager")
+        End Function
+
+    End Class
+
+End Namespace
