@@ -159,7 +159,7 @@ Public Class AppMessageExceptionHandler
             ' do nothing
         Else
             ' Save this error to Logify.
-            LogifyReportEvant(g_ServerName, SecurityManager.CurrentUser.U_ID, SecurityManager.CurrentUser.Email, Me.Host.AddressList.GetValue(0).ToString, Environment.MachineName, Now, e.Message, msg, My.Application.Deployment.CurrentVersion.ToString)
+            LogifyReportEvant(g_ServerName, SecurityManager.CurrentUser.U_ID, SecurityManager.CurrentUser.Email, Me.Host.AddressList.GetValue(0).ToString, Environment.MachineName, Now, e.Message, msg, My.Application.Info.Version.ToString)
         End If
 
         ' The server event log is written even when Logify is off. TargetSite is Nothing for an

@@ -17,7 +17,7 @@ Public Module UiDriver
             listener.Start()
             m_ServerPort = CType(listener.LocalEndpoint, IPEndPoint).Port
             listener.Stop()
-            AppServer.Host.Start(m_ServerPort)
+            AppServer.Host.Start(m_ServerPort, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data"))
         End If
         Return "http://localhost:" & m_ServerPort & "/"
     End Function

@@ -310,7 +310,7 @@ Namespace Services
         End Function
 
         Public Function ImportTmpBPAMERS_Staging(ByVal DtBizDate As Date, ByRef CheckResult As String, ByRef FilePathResult As String) As Boolean Implements IRadarPortFolioService.ImportTmpBPAMERS_Staging
-            CheckResult = ""
+            CheckResult = "Bond ratings imported for " & DtBizDate.ToString("dd-MMM-yyyy") & "."
             FilePathResult = ""
             Return True
         End Function
