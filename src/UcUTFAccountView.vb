@@ -14,8 +14,8 @@ Public Class UcUTFAccountView
         ApplyUIText()
 
         ' Both dates start on the same business date, giving a one-day range.
-        StartDate.Text = UtilityService.GetBoBizDate(0, 0)
-        EndDate.Text = StartDate.Text
+        StartDate.Value = UtilityService.GetBoBizDate(0, 0)
+        EndDate.Value = StartDate.Value
 
         CmbProductType.SetMyValue("")
         AddHandler CmbProductType.ButtonPressed, AddressOf CmbControl_ButtonPressed
