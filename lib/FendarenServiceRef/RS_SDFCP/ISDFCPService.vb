@@ -186,8 +186,6 @@ Namespace RS_SDFCP
         <OperationContract()>
         Sub UpdateAgentCampaign(ByVal ValidateAgentCampaignSdfDT As DsProAgyBo._AgentCampaignSdfDataTable)
         <OperationContract()>
-        Sub UpdateAgentChargeCodeCalsavo(ByVal dt As DsProAgyBo._AgentChargeCodeCalsavoDataTable)
-        <OperationContract()>
         Sub UpdateAgentChargeCodeSdf(ByVal ChargeCode As DsProAgyBo._AgentChargeCodeSdfDataTable)
         <OperationContract()>
         Sub UpdateAgentComCategory(ByVal AgentComCategorySDF As DsProAgyBo._AgentComCategorySdfDataTable)

@@ -372,10 +372,6 @@ Namespace RS_SDFCP
             Channel.UpdateAgentCampaign(ValidateAgentCampaignSdfDT)
         End Sub
 
-        Public Sub UpdateAgentChargeCodeCalsavo(ByVal dt As DsProAgyBo._AgentChargeCodeCalsavoDataTable) Implements ISDFCPService.UpdateAgentChargeCodeCalsavo
-            Channel.UpdateAgentChargeCodeCalsavo(dt)
-        End Sub
-
         Public Sub UpdateAgentChargeCodeSdf(ByVal ChargeCode As DsProAgyBo._AgentChargeCodeSdfDataTable) Implements ISDFCPService.UpdateAgentChargeCodeSdf
             Channel.UpdateAgentChargeCodeSdf(ChargeCode)
         End Sub

@@ -366,10 +366,6 @@ Namespace Services
             Save(ValidateAgentCampaignSdfDT)
         End Sub
 
-        Public Sub UpdateAgentChargeCodeCalsavo(ByVal dt As DsProAgyBo._AgentChargeCodeCalsavoDataTable) Implements ISDFCPService.UpdateAgentChargeCodeCalsavo
-            Save(dt)
-        End Sub
-
         Public Sub UpdateAgentChargeCodeSdf(ByVal ChargeCode As DsProAgyBo._AgentChargeCodeSdfDataTable) Implements ISDFCPService.UpdateAgentChargeCodeSdf
             Save(ChargeCode)
         End Sub
