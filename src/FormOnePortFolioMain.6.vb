@@ -443,6 +443,28 @@ Partial Public Class FormOnePortFolioMain
         FormRadarPortFolioMain.AddUC(uc, "Discretionor Order")
     End Sub
 
+    Private Sub BtnRPBEQTAllocation_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPBEQTAllocation.ItemClick
+        Try
+            Dim uc As New UcRSAllocation
+            FormRadarPortFolioMain.AddUC(uc, "EQT Allocation")
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub BtnRPBDISAllocation_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPBDISAllocation.ItemClick
+        Try
+            Dim uc As New UcRSAllocation
+            FormRadarPortFolioMain.AddUC(uc, "Discretionary Allocation")
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
     Private Sub BtnRPBEQTConfirmationLetter_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPBEQTConfirmationLetter.ItemClick
         Try
             Dim uc As New UcRSPrintComfirmation

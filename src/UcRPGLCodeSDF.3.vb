@@ -496,7 +496,7 @@ Partial Public Class UcRPGLCodeSdf
     Private Sub TxtAccType_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtAccType.Validating
         Try
             If sMode = "Add" And txtAccType.Text <> "" Then
-                If CStr(FendarenServices.UtilityService.GetDesc("qAccType", "BoAAAGLCodeSdf", "qAccType", txtAccType.Text, "")) <> "" Then
+                If CStr(FendarenServices.UtilityService.GetDesc("qAccType", "BoAAAGLCodeSdf", "qAccType", txtAccType.Text, "")) <> "0" Then
                     MessageBox.Show(txtAccType.Text & MYLanguage.Str_AlreadyExist, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     e.Cancel = True
                 End If

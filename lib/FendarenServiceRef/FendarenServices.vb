@@ -40,6 +40,7 @@ Partial Public Module FendarenServices
             Dim oldClient As ICommunicationObject = TryCast(field.GetValue(Nothing), ICommunicationObject)
             If oldClient IsNot Nothing Then oldClient.Abort()
             Dim client As Object = Activator.CreateInstance(field.FieldType, CreateBinding(), New EndpointAddress(baseAddress & field.Name & ".svc"))
+            CType(field.FieldType.GetProperty("Endpoint").GetValue(client, Nothing), Description.ServiceEndpoint).Behaviors.Add(New UnnamedDataTableBehavior)
             If s_UserName IsNot Nothing Then
                 Dim credentials As Description.ClientCredentials = CType(field.FieldType.GetProperty("ClientCredentials").GetValue(client, Nothing), Description.ClientCredentials)
                 credentials.UserName.UserName = s_UserName

@@ -7,7 +7,7 @@ Public Module Calendar
     ''' moved by offset working days (-1 the last business date).
     ''' </summary>
     Public Function BizDate(ByVal cycle As Integer, ByVal offset As Integer) As Date
-        Dim text As String = If(Store.Find("BizDate", "_aaAAACycleSdf", "qCycle", cycle.ToString()), "")
+        Dim text As String = If(Store.Find("BoBizDate", "_aaAAACycleSdf", "qCycle", cycle.ToString()), "")
         Dim day As Date = If(text = "", Date.Today, CDate(Store.ToType(text, GetType(Date))))
         Return AddWorkDays(day, offset)
     End Function

@@ -16,6 +16,12 @@ Public Class Host
         [Stop]()
         If String.IsNullOrEmpty(dataDir) Then dataDir = Path.Combine(Path.GetDirectoryName(GetType(Host).Assembly.Location), "Data")
         Store.Load(dataDir)
+        ' Each open service keeps a pool thread waiting for its next request: the pool starts with room for
+        ' all of them and for the requests themselves, or the first call waits while it slowly grows.
+        Dim workers, ports, maxWorkers, maxPorts As Integer
+        Threading.ThreadPool.GetMinThreads(workers, ports)
+        Threading.ThreadPool.GetMaxThreads(maxWorkers, maxPorts)
+        Threading.ThreadPool.SetMinThreads(Math.Max(workers, Math.Min(256, maxWorkers)), Math.Max(ports, Math.Min(256, maxPorts)))
         For Each serviceType As Type In GetType(Host).Assembly.GetTypes()
             If Not serviceType.IsClass OrElse serviceType.Namespace <> "AppServer.Services" Then Continue For
             Dim contract As Type = serviceType.GetInterfaces().FirstOrDefault(Function(i) i.GetCustomAttributes(GetType(ServiceContractAttribute), False).Length > 0)
@@ -26,6 +32,8 @@ Public Class Host
             Dim debug As ServiceDebugBehavior = serviceHost.Description.Behaviors.Find(Of ServiceDebugBehavior)()
             debug.IncludeExceptionDetailInFaults = True
             debug.HttpHelpPageEnabled = False
+            ' Calls run on the host's own threads, never through the opener's context (a client's UI thread in-process).
+            serviceHost.Description.Behaviors.Find(Of ServiceBehaviorAttribute)().UseSynchronizationContext = False
             serviceHost.Open()
             s_Hosts.Add(serviceHost)
         Next

@@ -226,14 +226,16 @@ Public Module Store
             For Each field As String In fields
                 If Not result.Columns.Contains(field) Then result.Columns.Add(field, source.Columns(field).DataType)
             Next
+            ' A key field may name several columns ("qAgentCode|AgentName"): the key is looked for in each.
+            Dim keyFields As String() = If(keyField, "").Split("|"c).Select(Function(f) f.Trim()).Where(Function(f) source.Columns.Contains(f)).ToArray()
             Dim found As DataRow()
             Try
-                found = source.Select(If(criteria, ""), If(String.IsNullOrEmpty(orderBy) OrElse Not source.Columns.Contains(orderBy), If(keyField, ""), orderBy))
+                found = source.Select(If(criteria, ""), If(String.IsNullOrEmpty(orderBy) OrElse Not source.Columns.Contains(orderBy), If(keyFields.Length > 0, keyFields(0), ""), orderBy))
             Catch ex As Exception
                 found = source.Select()
             End Try
             For Each row As DataRow In found
-                If Not String.IsNullOrEmpty(key) AndAlso source.Columns.Contains(keyField) AndAlso Not If(Text(row(keyField)), "").StartsWith(key.Trim().TrimEnd("%"c), StringComparison.OrdinalIgnoreCase) Then Continue For
+                If Not String.IsNullOrEmpty(key) AndAlso keyFields.Length > 0 AndAlso Not keyFields.Any(Function(f) If(Text(row(f)), "").StartsWith(key.Trim().TrimEnd("%"c), StringComparison.OrdinalIgnoreCase)) Then Continue For
                 Dim target As DataRow = result.NewRow()
                 For Each column As DataColumn In result.Columns
                     If source.Columns.Contains(column.ColumnName) Then target(column) = ToType(row(column.ColumnName), column.DataType)

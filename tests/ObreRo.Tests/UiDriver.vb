@@ -8,6 +8,9 @@ Public Module UiDriver
 
     Public ReadOnly Messages As New List(Of String)
 
+    ''' <summary>What the next message boxes are answered with (a box with no answer queued is closed).</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+
     Private m_ServerPort As Integer
 
     ''' <summary>Starts the application server stand-in once, on a free port, and returns its address.</summary>
@@ -17,10 +20,58 @@ Public Module UiDriver
             listener.Start()
             m_ServerPort = CType(listener.LocalEndpoint, IPEndPoint).Port
             listener.Stop()
-            AppServer.Host.Start(m_ServerPort, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data"))
+            ' Opened on a thread of its own, so that no window's synchronization context carries its calls
+            ' (a call from that window's thread would wait for itself).
+            Dim opener As New Threading.Thread(Sub() AppServer.Host.Start(m_ServerPort, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data")))
+            opener.Start()
+            opener.Join()
         End If
         Return "http://localhost:" & m_ServerPort & "/"
     End Function
+
+    ''' <summary>Signs in as the sample user the way Sub Main does (MainMdl.Authenticate with FormLogin
+    ''' filled in as the user would), once per run.</summary>
+    Public Sub SignIn()
+        If FendarenServiceRef.FendarenServices.SecurityManager.CurrentUser IsNot Nothing Then Return
+        ProgramThread()
+        Dim address As String = ServerAddress()
+        Dim fill As New Timer With {.Interval = 100}
+        Dim filled As Boolean = False
+        AddHandler fill.Tick, Sub()
+                                  AnswerMessageBoxes()
+                                  Dim login As ObreRo.FormLogin = Application.OpenForms.OfType(Of ObreRo.FormLogin)().FirstOrDefault()
+                                  If filled OrElse login Is Nothing OrElse Not login.Visible Then Return
+                                  filled = True
+                                  Find(Of DevExpress.XtraEditors.TextEdit)(login, "TxtWebService").Text = address
+                                  Find(Of DevExpress.XtraEditors.TextEdit)(login, "TxtUsername").Text = "admin"
+                                  Find(Of DevExpress.XtraEditors.TextEdit)(login, "TxtPassword").Text = "Admin@2026"
+                                  login.BeginInvoke(New Action(Sub() Press(login, "BtnLogin")))
+                              End Sub
+        fill.Start()
+        ' Message boxes shown outside RunModal (a screen's constructor) are answered too, from here on.
+        Dim answerAlways As New Timer With {.Interval = 250}
+        AddHandler answerAlways.Tick, Sub() AnswerMessageBoxes()
+        answerAlways.Start()
+        Dim authenticate As MethodInfo = GetType(ObreRo.FormLogin).Assembly.GetType("ObreRo.MainMdl").GetMethod("Authenticate", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim signedIn As Boolean = CBool(authenticate.Invoke(Nothing, Nothing))
+        fill.Stop()
+        If Not signedIn Then Throw New InvalidOperationException("The sample user did not sign in: " & String.Join("; ", Messages))
+    End Sub
+
+    ''' <summary>Opens a screen as its ribbon handler does (FormRadarPortFolioMain.AddUC in a tab), shows the
+    ''' tab host while the step runs, and returns when it closes.</summary>
+    Public Sub OpenTab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
+        SignIn()
+        Dim host As New ObreRo.FormRadarPortFolioMain
+        host.AddUC(screen, title)
+        RunModal(host, stepOnScreen)
+    End Sub
+
+    ''' <summary>Shows a dialog as its ribbon handler does (ShowDialog), signed in, while the step runs.</summary>
+    Public Sub OpenDialog(ByVal dialog As Form, ByVal stepOnDialog As Action)
+        SignIn()
+        RunModal(dialog, stepOnDialog)
+    End Sub
 
     Public Function Find(Of T As Control)(ByVal root As Control, ByVal name As String) As T
         For Each child As Control In root.Controls
@@ -34,18 +85,25 @@ Public Module UiDriver
     ''' <summary>Shows the form modally, runs the step once it is up, and returns when it closes
     ''' (the step or the code closes it; a form still open after the step is closed).</summary>
     Public Sub RunModal(ByVal form As Form, ByVal stepOnForm As Action)
+        ProgramThread()
         Messages.Clear()
+        Dim failure As Exception = Nothing
         Dim answer As New Timer With {.Interval = 100}
         AddHandler answer.Tick, Sub() AnswerMessageBoxes()
         AddHandler form.Shown, Sub()
-                                   answer.Start()
                                    form.BeginInvoke(New Action(Sub()
-                                                                   stepOnForm()
+                                                                   Try
+                                                                       stepOnForm()
+                                                                   Catch ex As Exception
+                                                                       failure = ex
+                                                                   End Try
                                                                    If form.Visible Then form.BeginInvoke(New Action(AddressOf form.Close))
                                                                End Sub))
                                End Sub
+        answer.Start()
         form.ShowDialog()
         answer.Stop()
+        If failure IsNot Nothing Then Throw New Exception("The step failed: " & failure.Message, failure)
     End Sub
 
     ''' <summary>Presses a button as the user would.</summary>
@@ -53,12 +111,26 @@ Public Module UiDriver
         Find(Of Button)(root, name).PerformClick()
     End Sub
 
+    ''' <summary>The test thread runs the windows as the program's main thread does, with no synchronization
+    ''' context of the test runner's (a service call between two windows would wait on it for ever).</summary>
+    Private Sub ProgramThread()
+        If TypeOf Threading.SynchronizationContext.Current IsNot WindowsFormsSynchronizationContext Then
+            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        End If
+    End Sub
+
     Private Sub AnswerMessageBoxes()
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If open.GetType().Name.Contains("MessageBox") Then
+            If open.GetType().Name.Contains("MessageBox") AndAlso open.Visible AndAlso Not open.Disposing AndAlso Not open.IsDisposed Then
                 Dim textField As FieldInfo = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(textField IsNot Nothing, CStr(textField.GetValue(open)), open.Text))
-                open.Close()
+                Dim answerButton As Button = Nothing
+                If Answers.Count > 0 Then
+                    Dim wanted As DialogResult = Answers.Peek()
+                    answerButton = open.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = wanted OrElse b.Text.Replace("&", "") = wanted.ToString())
+                    If answerButton IsNot Nothing Then Answers.Dequeue()
+                End If
+                If answerButton IsNot Nothing Then answerButton.PerformClick() Else open.Close()
             End If
         Next
     End Sub

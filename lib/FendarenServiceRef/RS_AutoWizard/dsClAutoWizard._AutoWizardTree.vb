@@ -6,7 +6,7 @@ Namespace RS_AutoWizard
             Inherits FendarenDataTable(Of _AutoWizardTreeRow)
 
             Public Sub New()
-                MyBase.New("_AutoWizardTree")
+                MyBase.New("_AutoWizardTree", "AWT_ID", GetType(Int32), "AWT_AWT_ID", GetType(Int32), "AWT_Title", GetType(String), "AWT_Icon", GetType(Int32), "AWT_AW_ID", GetType(String), "AWT_ToolTip", GetType(String))
             End Sub
 
             Public Function New_AutoWizardTreeRow() As _AutoWizardTreeRow

@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of sp_GenCashPoolFundComponentRow)
 
             Public Sub New()
-                MyBase.New("sp_GenCashPoolFundComponent", "Amount", GetType(Decimal), "CashAvailable", GetType(String), "FundName", GetType(String), "GLBankBalance", GetType(Decimal), "Inflow", GetType(String), "MarketValueSC", GetType(Decimal), "Outflow", GetType(String), "Select", GetType(String), "Unit", GetType(Decimal), "qCPCode", GetType(String), "qCurrency", GetType(String), "qFundCode", GetType(String))
+                MyBase.New("sp_GenCashPoolFundComponent", "FundName", GetType(String), "GLBankBalance", GetType(Decimal), "Inflow", GetType(String), "MarketValueSC", GetType(Decimal), "Outflow", GetType(String), "qCPCode", GetType(String), "qCurrency", GetType(String), "qFundCode", GetType(String))
             End Sub
 
             Public Function Newsp_GenCashPoolFundComponentRow() As sp_GenCashPoolFundComponentRow

@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of sp_GenRCBankDetailRow)
 
             Public Sub New()
-                MyBase.New("sp_GenRCBankDetail", "qFundCode", GetType(String), "ActualBankBalance", GetType(Decimal), "AdditionalCash", GetType(String), "CPT1", GetType(String), "CPT2", GetType(String), "CPT3", GetType(String), "CPTT", GetType(String), "CapitalInOut", GetType(String), "CashAvailable", GetType(String), "CreditLimit", GetType(String), "EffectiveBankBalance", GetType(Decimal), "FundName", GetType(String), "GLBankBalance", GetType(Decimal), "GroupID", GetType(String), "InFlow", GetType(String), "OutFlow", GetType(String), "PlaceFlag", GetType(String), "Select", GetType(String), "Unsettle", GetType(String), "qCPCode", GetType(String), "qCurrencyCode", GetType(String))
+                MyBase.New("sp_GenRCBankDetail", "qFundCode", GetType(String), "CreditLimit", GetType(String), "FundName", GetType(String), "GLBankBalance", GetType(Decimal), "InFlow", GetType(String), "OutFlow", GetType(String), "PlaceFlag", GetType(String), "qCPCode", GetType(String), "qCurrencyCode", GetType(String))
             End Sub
 
             Public Function Newsp_GenRCBankDetailRow() As sp_GenRCBankDetailRow

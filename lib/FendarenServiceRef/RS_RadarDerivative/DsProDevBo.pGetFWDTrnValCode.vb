@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of pGetFWDTrnValCodeRow)
 
             Public Sub New()
-                MyBase.New("pGetFWDTrnValCode", "AccDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "Select", GetType(String), "TradeDate", GetType(DateTime), "UnitFaceValue", GetType(Decimal), "ValCode", GetType(String), "fTranRefPrice", GetType(Decimal), "qCurrencyCode", GetType(String), "qCurrencyPair", GetType(String), "qFloatCurrency", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "qVoucherID", GetType(String))
+                MyBase.New("pGetFWDTrnValCode", "AccDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "TradeDate", GetType(DateTime), "UnitFaceValue", GetType(Decimal), "ValCode", GetType(String), "fTranRefPrice", GetType(Decimal), "qCurrencyCode", GetType(String), "qCurrencyPair", GetType(String), "qFloatCurrency", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "qVoucherID", GetType(String))
             End Sub
 
             Public Function NewpGetFWDTrnValCodeRow() As pGetFWDTrnValCodeRow

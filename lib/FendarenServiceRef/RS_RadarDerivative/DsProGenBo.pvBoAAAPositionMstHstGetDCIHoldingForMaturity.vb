@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of pvBoAAAPositionMstHstGetDCIHoldingForMaturityRow)
 
             Public Sub New()
-                MyBase.New("pvBoAAAPositionMstHstGetDCIHoldingForMaturity", "ConvertUnderlying", GetType(String), "CostSC", GetType(Decimal), "ExpiryRate", GetType(Decimal), "LCD", GetType(DateTime), "MaturityDate", GetType(DateTime), "MaturityProfit", GetType(Decimal), "NCD", GetType(DateTime), "ParcelID", GetType(String), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "Select", GetType(String), "StockCurrency", GetType(String), "UnderlyingAsset", GetType(String), "UnitFaceValue", GetType(Decimal), "fRefPrice", GetType(Decimal), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("pvBoAAAPositionMstHstGetDCIHoldingForMaturity", "ConvertUnderlying", GetType(String), "CostSC", GetType(Decimal), "ExpiryRate", GetType(Decimal), "LCD", GetType(DateTime), "MaturityDate", GetType(DateTime), "MaturityProfit", GetType(Decimal), "NCD", GetType(DateTime), "ParcelID", GetType(String), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "StockCurrency", GetType(String), "UnderlyingAsset", GetType(String), "UnitFaceValue", GetType(Decimal), "fRefPrice", GetType(Decimal), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function NewpvBoAAAPositionMstHstGetDCIHoldingForMaturityRow() As pvBoAAAPositionMstHstGetDCIHoldingForMaturityRow

@@ -6,7 +6,7 @@ Namespace RS_SDFCP
             Inherits FendarenDataTable(Of _AgentPaymentTrnRow)
 
             Public Sub New()
-                MyBase.New("_AgentPaymentTrn", "Amount", GetType(Decimal), "CloseDate", GetType(DateTime), "Currency", GetType(String), "NetAmount", GetType(Decimal), "PaymentDate", GetType(DateTime), "PaymentRef", GetType(String), "Select", GetType(String), "Tax", GetType(String), "TaxRate", GetType(Decimal), "VoucherNo", GetType(String), "qAgentCode", GetType(String), "qBankAccount", GetType(String), "qTranID", GetType(String))
+                MyBase.New("_AgentPaymentTrn", "Amount", GetType(Decimal), "CloseDate", GetType(DateTime), "Currency", GetType(String), "NetAmount", GetType(Decimal), "PaymentDate", GetType(DateTime), "PaymentRef", GetType(String), "Tax", GetType(String), "TaxRate", GetType(Decimal), "VoucherNo", GetType(String), "qAgentCode", GetType(String), "qBankAccount", GetType(String), "qTranID", GetType(String))
             End Sub
 
             Public Function New_AgentPaymentTrnRow() As _AgentPaymentTrnRow

@@ -6,7 +6,7 @@ Namespace RS_SDFCP
             Inherits FendarenDataTable(Of pvGetAgentPaymentTrnDataRow)
 
             Public Sub New()
-                MyBase.New("pvGetAgentPaymentTrnData", "AgentName", GetType(String), "Amount", GetType(Decimal), "CloseDate", GetType(DateTime), "CoBankAccount", GetType(String), "Currency", GetType(String), "NetAmount", GetType(Decimal), "PaymentDate", GetType(DateTime), "PaymentRef", GetType(String), "Select", GetType(String), "Tax", GetType(String), "TaxRate", GetType(Decimal), "VoucherNo", GetType(String), "qAgentCode", GetType(String), "qBankAccount", GetType(String), "qTranID", GetType(String))
+                MyBase.New("pvGetAgentPaymentTrnData", "AgentName", GetType(String), "Amount", GetType(Decimal), "CloseDate", GetType(DateTime), "CoBankAccount", GetType(String), "Currency", GetType(String), "NetAmount", GetType(Decimal), "PaymentDate", GetType(DateTime), "PaymentRef", GetType(String), "Tax", GetType(String), "TaxRate", GetType(Decimal), "VoucherNo", GetType(String), "qAgentCode", GetType(String), "qBankAccount", GetType(String), "qTranID", GetType(String))
             End Sub
 
             Public Function NewpvGetAgentPaymentTrnDataRow() As pvGetAgentPaymentTrnDataRow

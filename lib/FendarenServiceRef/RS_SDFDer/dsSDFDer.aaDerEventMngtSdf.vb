@@ -6,7 +6,7 @@ Namespace RS_SDFDer
             Inherits FendarenDataTable(Of aaDerEventMngtSdfRow)
 
             Public Sub New()
-                MyBase.New("aaDerEventMngtSdf", "EndDate", GetType(DateTime), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "qEventID", GetType(String), "qStockCode", GetType(String), "qUnderlyingCode", GetType(String))
+                MyBase.New("aaDerEventMngtSdf", "EndDate", GetType(DateTime), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "qEventID", GetType(String), "qStockCode", GetType(String), "qUnderlyingCode", GetType(String), "PeriodNo", GetType(String), "StartDate", GetType(DateTime), "SettlementDate", GetType(DateTime), "TradingDays", GetType(Int32), "FlStrikePricePerc", GetType(Decimal), "FlStrikePrice", GetType(Decimal), "FlKOPricePerc", GetType(Decimal), "FlKOPrice", GetType(Decimal), "FlCallStrikePricePerc", GetType(Decimal), "FlCallStrikePrice", GetType(Decimal), "FlKIPricePerc", GetType(Decimal), "FlKIPrice", GetType(Decimal))
             End Sub
 
             Public Function NewaaDerEventMngtSdfRow() As aaDerEventMngtSdfRow

@@ -6,7 +6,7 @@ Namespace RS_SDFGeneral
             Inherits FendarenDataTable(Of aaAAAMngSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAAMngSdf", "Path", GetType(String), "qManagerCode", GetType(String), "StartRow", GetType(Int32), "BondDone", GetType(String), "BondTotal", GetType(String), "CashDone", GetType(String), "CashTotal", GetType(String), "EquityDone", GetType(String), "EquityTotal", GetType(String), "FileExist", GetType(String), "ManagerName", GetType(String), "Select", GetType(String))
+                MyBase.New("aaAAAMngSdf", "Path", GetType(String), "qManagerCode", GetType(String), "StartRow", GetType(Int32), "ManagerName", GetType(String))
             End Sub
 
             Public Function NewaaAAAMngSdfRow() As aaAAAMngSdfRow

@@ -6,7 +6,7 @@ Namespace RS_SDFSODEOD
             Inherits FendarenDataTable(Of BoAAASODEODSdfRow)
 
             Public Sub New()
-                MyBase.New("BoAAASODEODSdf", "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "qScriptID", GetType(String), "ScriptDesc", GetType(String), "Sequence1", GetType(String), "Sequence2", GetType(String), "Col_Completed", GetType(String), "RootScriptID", GetType(String), "SequenceNo", GetType(String), "col_Message", GetType(String), "col_Status", GetType(String))
+                MyBase.New("BoAAASODEODSdf", "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "qScriptID", GetType(String), "ScriptDesc", GetType(String), "Sequence1", GetType(String), "Sequence2", GetType(String), "Col_Completed", GetType(String), "RootScriptID", GetType(String), "SequenceNo", GetType(String))
             End Sub
 
             Public Function NewBoAAASODEODSdfRow() As BoAAASODEODSdfRow

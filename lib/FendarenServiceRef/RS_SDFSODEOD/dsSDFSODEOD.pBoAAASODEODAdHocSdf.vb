@@ -6,7 +6,7 @@ Namespace RS_SDFSODEOD
             Inherits FendarenDataTable(Of pBoAAASODEODAdHocSdfRow)
 
             Public Sub New()
-                MyBase.New("pBoAAASODEODAdHocSdf", "qProcessTypeID", GetType(String), "qScriptID", GetType(String), "ScriptDesc", GetType(String), "Sequence", GetType(Int32), "Col_Completed", GetType(String), "SequenceNo", GetType(String), "col_Message", GetType(String), "col_Status", GetType(String))
+                MyBase.New("pBoAAASODEODAdHocSdf", "qProcessTypeID", GetType(String), "qScriptID", GetType(String), "ScriptDesc", GetType(String), "Sequence", GetType(Int32))
             End Sub
 
             Public Function NewpBoAAASODEODAdHocSdfRow() As pBoAAASODEODAdHocSdfRow

@@ -6,7 +6,7 @@ Namespace RS_SDFSODEOD
             Inherits FendarenDataTable(Of sp_GetCycleScriptListByCycleRootScriptIDRow)
 
             Public Sub New()
-                MyBase.New("sp_GetCycleScriptListByCycleRootScriptID", "SequenceNo", GetType(Int32), "Col_Completed", GetType(String), "Col_Status", GetType(String), "ScriptDesc", GetType(String), "col_Message", GetType(String), "qScriptID", GetType(String))
+                MyBase.New("sp_GetCycleScriptListByCycleRootScriptID", "SequenceNo", GetType(Int32), "ScriptDesc", GetType(String), "qScriptID", GetType(String))
             End Sub
 
             Public Function Newsp_GetCycleScriptListByCycleRootScriptIDRow() As sp_GetCycleScriptListByCycleRootScriptIDRow

@@ -6,7 +6,7 @@ Namespace RS_Setting
             Inherits FendarenDataTable(Of _aaAAACycleSdfRow)
 
             Public Sub New()
-                MyBase.New("_aaAAACycleSdf", "qCycle", GetType(Int32), "Description", GetType(String), "BoBizDate", GetType(DateTime), "BoLstBizDate", GetType(DateTime), "BoLstLstBizDate", GetType(DateTime), "CurSeq", GetType(Int32), "EODLock", GetType(Boolean), "OptSeq", GetType(Int32))
+                MyBase.New("_aaAAACycleSdf", "qCycle", GetType(Int32), "Description", GetType(String), "BoBizDate", GetType(DateTime), "BoLstBizDate", GetType(DateTime), "BoLstLstBizDate", GetType(DateTime), "CurSeq", GetType(Int32), "EODLock", GetType(Boolean), "OptSeq", GetType(String))
                 SetPrimaryKey("qCycle")
             End Sub
 
@@ -85,11 +85,11 @@ Namespace RS_Setting
                 End Set
             End Property
 
-            Public Property OptSeq As Integer
+            Public Property OptSeq As String
                 Get
-                    Return GetValue(Of Integer)("OptSeq")
+                    Return GetValue(Of String)("OptSeq")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As String)
                     Me("OptSeq") = value
                 End Set
             End Property

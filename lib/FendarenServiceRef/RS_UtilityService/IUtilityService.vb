@@ -20,7 +20,7 @@ Namespace RS_UtilityService
         <OperationContract()>
         Function GetLookUpData(ByVal Data As String, ByVal Table As String, Optional ByVal Key As String = "", Optional ByVal Where As String = "", Optional ByVal KeyField As String = "", Optional ByVal OrderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable
         <OperationContract()>
-        Function GetDynamicData(Optional ByVal sql As String = "") As DataTable
+        Function GetDynamicData(Optional ByVal sql As String = "") As dsSDFSystem.sp_DynamicSQLDataTable
         <OperationContract()>
         Function GetColList(ByVal tableName As String) As dsSDFSystem.sp_DynamicSQLDataTable
         <OperationContract()>

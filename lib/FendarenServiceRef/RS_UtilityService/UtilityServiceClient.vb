@@ -40,7 +40,7 @@ Namespace RS_UtilityService
             Return Channel.GetLookUpData(Data, Table, Key, Where, KeyField, OrderBy)
         End Function
 
-        Public Function GetDynamicData(Optional ByVal sql As String = "") As DataTable Implements IUtilityService.GetDynamicData
+        Public Function GetDynamicData(Optional ByVal sql As String = "") As dsSDFSystem.sp_DynamicSQLDataTable Implements IUtilityService.GetDynamicData
             Return Channel.GetDynamicData(sql)
         End Function
 

@@ -7,7 +7,8 @@ Namespace Services
         Implements ICALSAVORateRefService
 
         Public Function GetSpIndexRate(ByVal qIndexBenchMark As String, ByVal dtpStartDate As Date, ByVal dtpEndDate As Date) As dsCALSAVORateRef.BoAAASpIndexIntRateTrnDataTable Implements ICALSAVORateRefService.GetSpIndexRate
-            Return Rows(New dsCALSAVORateRef.BoAAASpIndexIntRateTrnDataTable, "qIndexBenchmark", qIndexBenchMark)
+            ' The rates of the value dates between the two dates, the benchmark as a pattern (%% for all).
+            Return FilteredBetween(New dsCALSAVORateRef.BoAAASpIndexIntRateTrnDataTable, "ValueDate", dtpStartDate, dtpEndDate, "qIndexBenchmark", qIndexBenchMark)
         End Function
 
         Public Sub UpdateBoAAASpIndexIntRateTrn(ByVal dtSPRate As dsCALSAVORateRef.BoAAASpIndexIntRateTrnDataTable) Implements ICALSAVORateRefService.UpdateBoAAASpIndexIntRateTrn

@@ -7,7 +7,8 @@ Namespace Services
         Implements ILodgementService
 
         Public Function Lod_Covenants_GetByFilter(ByVal m_CovenantCode As String, ByVal p2 As String) As DsProAgyBo.Lod_CovenantsDataTable Implements ILodgementService.Lod_Covenants_GetByFilter
-            Return Rows(New DsProAgyBo.Lod_CovenantsDataTable, "CovenantCode", m_CovenantCode)
+            ' An empty covenant code lists every covenant.
+            Return Rows(New DsProAgyBo.Lod_CovenantsDataTable, "CovenantCode", KeyOrAll(m_CovenantCode))
         End Function
 
         Public Function Lod_CovenantBreakdown_GetByCovenant(ByVal txtCovenantCode As String) As DsProAgyBo.Lod_CovenantBreakdownDataTable Implements ILodgementService.Lod_CovenantBreakdown_GetByCovenant

@@ -345,7 +345,7 @@ Namespace Services
         End Sub
 
         Public Sub UpdateSODEOD(ByVal Process As String, ByVal Cycle As Integer) Implements IProcessingService.UpdateSODEOD
-            If String.Equals(Process, "EOD", StringComparison.OrdinalIgnoreCase) Then Upsert("_aaAAACycleSdf", 1, "qCycle", Cycle, "BizDate", Calendar.BizDate(Cycle, 1), "EODLock", 0)
+            If String.Equals(Process, "EOD", StringComparison.OrdinalIgnoreCase) Then Upsert("_aaAAACycleSdf", 1, "qCycle", Cycle, "BoBizDate", Calendar.BizDate(Cycle, 1), "EODLock", 0)
         End Sub
 
         Public Sub UpliftMM(ByVal CashMtyStockCode As String, ByVal Year As Double, ByVal p2 As Boolean, ByVal Swap_Form As String, ByVal FromFund As String, ByVal ToFund As String, ByVal Trandate As Date, ByVal Trandate2 As Date, ByVal Trandate3 As Date, ByVal Trandate4 As Date, ByVal Trandate5 As Date, ByVal CashMMUplift_CostCenterStockCash As String, ByVal CashMtyCCY As String, ByVal SpotRate As Double, ByVal CostFC As Double, ByVal TotalAccruedInterestAES As Double, ByVal CostSC As Double, ByVal CostFC2 As Double, ByVal CostFC3 As Double, ByVal CashMMUplift_StockCode As String, ByVal CashMMUplift_Counterparty As String, ByVal CostSC2 As Double, ByVal Remark As String, ByVal AccruedInterest As Double, ByVal ParcelID As String, ByVal KeyInDate As String, ByVal KeyInBy As String) Implements IProcessingService.UpliftMM

@@ -63,7 +63,7 @@ Namespace Services
         End Function
 
         Public Function GetSecAgentCode(ByVal SecAgentCode As String) As DSProLonBo.BoLonSecAgentSdfDataTable Implements IRadarLoanService.GetSecAgentCode
-            Return Filtered(New DSProLonBo.BoLonSecAgentSdfDataTable)
+            Return Filtered(New DSProLonBo.BoLonSecAgentSdfDataTable, "qSecAgentCode", SecAgentCode)
         End Function
 
         Public Function ReverseLoanEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date) As Boolean Implements IRadarLoanService.ReverseLoanEvent

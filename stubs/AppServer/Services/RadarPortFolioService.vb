@@ -265,7 +265,7 @@ Namespace Services
         End Function
 
         Public Function GetsettleTrnByAccDate(ByVal ToShortDateString As Date) As DsProGenBo.BoAAASettlementTrnDataTable Implements IRadarPortFolioService.GetsettleTrnByAccDate
-            Return ListRows(New DsProGenBo.BoAAASettlementTrnDataTable)
+            Return ListRows(New DsProGenBo.BoAAASettlementTrnDataTable, "AccDate", ToShortDateString.Date)
         End Function
 
         Public Function GetSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetSettMasterDetails

@@ -14,8 +14,40 @@ Namespace Services
             Return Rows(New dsClReportWizard.aaAAARptUserRptProcSettingDataTable)
         End Function
 
+        ''' <summary>
+        ''' Type 1 reads a table: the fields named (a|b|c, or * for all) of the rows whose key field
+        ''' compares with the value given ("=" or "&lt;&gt;"; no key field: every row; a key field the table lacks: none), in the order named
+        ''' by the last argument. A source that joins tables and type 2 (a database function) answer
+        ''' an empty table.
+        ''' </summary>
         Public Function GetDynamicReportData(ByVal p1 As Integer, ByVal fn_GetMonthEndDate As String, ByVal p3 As String, ByVal p4 As String, ByVal GetBoBizDate As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String) As DataTable Implements IRadarReportService.GetDynamicReportData
-            Return New DataTable("GetDynamicReportData")
+            Dim result As New DataTable("GetDynamicReportData")
+            Dim source As String = If(fn_GetMonthEndDate, "").Trim()
+            If p1 <> 1 OrElse source = "" OrElse source.Contains(" ") Then Return result
+            Dim store As DataTable = Table(source)
+            Dim fields As New List(Of String)
+            If String.IsNullOrEmpty(p3) OrElse p3.Trim() = "*" Then
+                fields.AddRange(store.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
+            Else
+                fields.AddRange(p3.Split("|"c).Select(Function(f) f.Trim()))
+            End If
+            For Each f In fields
+                result.Columns.Add(f, If(store.Columns.Contains(f), store.Columns(f).DataType, GetType(String)))
+            Next
+            Dim rows As IEnumerable(Of DataRow) = store.Rows.Cast(Of DataRow)()
+            If Not String.IsNullOrEmpty(p4) Then
+                Dim notEqual As Boolean = (If(p6, "=").Trim() = "<>")
+                rows = If(store.Columns.Contains(p4), rows.Where(Function(r) Same(r(p4), GetBoBizDate) Xor notEqual).ToList(), New List(Of DataRow))
+            End If
+            For Each r In rows
+                result.Rows.Add(fields.Select(Function(f) If(store.Columns.Contains(f), r(f), DBNull.Value)).ToArray())
+            Next
+            If Not String.IsNullOrEmpty(p8) AndAlso result.Columns.Contains(p8) Then
+                result.DefaultView.Sort = p8
+                result = result.DefaultView.ToTable("GetDynamicReportData")
+            End If
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetReportWizardRecord(ByVal v_sRepID As String) As dsSDFGeneral.aaAAARepWizSdfDataTable Implements IRadarReportService.GetReportWizardRecord
@@ -34,7 +66,7 @@ Namespace Services
         End Sub
 
         Public Function GetReportTemplateByName(ByVal v_sRptName As String) As dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable Implements IRadarReportService.GetReportTemplateByName
-            Return Rows(New dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable)
+            Return Rows(New dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable, "vaRptName", v_sRptName)
         End Function
 
         Public Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal p5 As String) As Integer Implements IRadarReportService.SplitReportPreviewByKeyAndExport
@@ -64,8 +96,21 @@ Namespace Services
         Public Sub UserReportSecurityAssign(ByVal cmbRptName As String, ByVal sEditors As String, ByVal sViewers As String) Implements IRadarReportService.UserReportSecurityAssign
         End Sub
 
+        ''' <summary>
+        ''' The user-defined reports (the report wizard's saved templates): name, title, report type and
+        ''' the type's description. Viewers and editors are not told apart here: both lists hold every report.
+        ''' </summary>
         Public Function GetUserDefinedReportList(ByVal edit As String) As DataTable Implements IRadarReportService.GetUserDefinedReportList
-            Return New DataTable("GetUserDefinedReportList")
+            Dim result As New DataTable("GetUserDefinedReportList")
+            For Each name As String In {"vaRptName", "vaRptTitle", "qRptType", "vaDesc"}
+                result.Columns.Add(name, GetType(String))
+            Next
+            For Each row As DataRow In Table("aaAAARptWizardTemplateSave").Rows
+                Dim rptType As Object = If(row.Table.Columns.Contains("qRptType"), row("qRptType"), DBNull.Value)
+                result.Rows.Add(Text(row("vaRptName")), If(row.Table.Columns.Contains("vaRptTitle"), Text(row("vaRptTitle")), ""), Text(rptType), Desc("vaDesc", "aaAAARptTypeSDF", "qRptType", Text(rptType)))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub SaveUserDefinedRptFile(ByVal Name As String, ByVal sSQL As String) Implements IRadarReportService.SaveUserDefinedRptFile

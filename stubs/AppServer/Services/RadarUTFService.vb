@@ -99,7 +99,8 @@ Namespace Services
         End Function
 
         Public Function GetEditnReversalView(ByVal EStartDate As Date, ByVal EEndDate As Date, ByVal Fund As String, ByVal Stock As String, ByVal Agent As String, ByVal OrderCode As String, ByVal ceActionType As Integer) As DataTable Implements IRadarUTFService.GetEditnReversalView
-            Return Filtered(Table("FoUTFPositionTrn").Clone())
+            ' The UTF orders traded between the two dates, fund, stock, agent and order code as patterns (%% for all).
+            Return FilteredBetween(Table("FoUTFPositionTrn").Clone(), "TradeDate", EStartDate, EEndDate, "qFundCode", Fund, "qStockCode", Stock, "qAgentCode", Agent, "qTrnCode", OrderCode)
         End Function
 
         Public Function GetFoUTFLoadDataOrder(ByVal FundGrpCode As String) As DsProUTFFo.FoUTFLoaddataorderDataTable Implements IRadarUTFService.GetFoUTFLoadDataOrder
@@ -172,7 +173,22 @@ Namespace Services
         End Function
 
         Public Function GetStockPriceView(ByVal ValueDate As Date, ByVal LastValueDate As Date, ByVal StockCodeI As String, ByVal FundHouse As String) As DsProUTFFo.sp_UTFGetStockPriceDataTable Implements IRadarUTFService.GetStockPriceView
-            Return FilteredFrom("BoUTFUnitPricesTrn", New DsProUTFFo.sp_UTFGetStockPriceDataTable, "ValueDate", ValueDate, "LastValueDate", LastValueDate)
+            ' The prices stored for the value date (stock code as a pattern, %% for all), each with the
+            ' prices of the same stock on the last value date in its Last* columns.
+            Dim result As New DsProUTFFo.sp_UTFGetStockPriceDataTable
+            Dim name As String = result.TableName
+            result.TableName = "BoUTFUnitPricesTrn"
+            FilteredBetween(result, "ValueDate", ValueDate, ValueDate, "qStockCode", StockCodeI)
+            result.TableName = name
+            For Each row As DataRow In result.Rows
+                Dim last As DsProUTFFo.BoUTFUnitPricesTrnDataTable = FilteredBetween(New DsProUTFFo.BoUTFUnitPricesTrnDataTable, "ValueDate", LastValueDate, LastValueDate, "qStockCode", row("qStockCode"))
+                If last.Rows.Count = 0 Then Continue For
+                For Each price As String In {"BuyPrice", "RedeemPrice", "ValuePrice", "ValuePrice12D", "HWM", "GrossPerfFeePrice"}
+                    If result.Columns.Contains("Last" & price) AndAlso last.Columns.Contains(price) Then row("Last" & price) = last.Rows(0)(price)
+                Next
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUnitPricesTrnbyStockValuedate(ByVal StockCode As String, ByVal ValueDate As Date) As DsProUTFFo.BoUTFUnitPricesTrnDataTable Implements IRadarUTFService.GetUnitPricesTrnbyStockValuedate

@@ -53,7 +53,7 @@ Namespace Services
         End Function
 
         Public Function GetDataByPrefix(ByVal Prefix As String) As dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable Implements ISDFAccoutingService.GetDataByPrefix
-            Return Filtered(New dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable, "qGLMapLib", Prefix)
+            Return Filtered(New dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable, "Prefix", Prefix)
         End Function
 
         Public Function GetEOMPMFeeAccrualByFundGrpNDate(ByVal FundGrp As String, ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCoID As String) As dsSDFAccounting.pvBoAAAFeeAccrualEOMHstSelectByFundGrpNDateDataTable Implements ISDFAccoutingService.GetEOMPMFeeAccrualByFundGrpNDate

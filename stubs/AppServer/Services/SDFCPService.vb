@@ -119,7 +119,7 @@ Namespace Services
         End Function
 
         Public Function GetAgentComCategoryDetails(ByVal AgentCommCat As String, ByVal AgencyCode As String) As DsProAgyBo._AgentComCategorySdfDataTable Implements ISDFCPService.GetAgentComCategoryDetails
-            Return Filtered(New DsProAgyBo._AgentComCategorySdfDataTable, "qAgentComCat", AgentCommCat, "qAgencyCode", AgencyCode)
+            Return Filtered(New DsProAgyBo._AgentComCategorySdfDataTable, "qAgentComCategory", AgentCommCat, "qAgencyCode", AgencyCode)
         End Function
 
         Public Function GetAgentCommission(ByVal qEventTrxID As String) As DsProAgyBo._AgentOverrideHistoryDataTable Implements ISDFCPService.GetAgentCommission
@@ -143,7 +143,7 @@ Namespace Services
         End Function
 
         Public Function GetAgentListing(ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentListing
-            Return Filtered(Table("_AgentSdf").Clone())
+            Return Filtered(Table("_AgentSdf").Clone(), "qAgentCode", qAgentCode)
         End Function
 
         Public Function GetAgentMiscCommTrn(ByVal contract As String, ByVal trnDate As Date) As DsProAgyBo._AgentMiscCommTrnDataTable Implements ISDFCPService.GetAgentMiscCommTrn
@@ -207,15 +207,15 @@ Namespace Services
         End Function
 
         Public Function GetChargeCodeDetails(ByVal Code As String) As DsProAgyBo._AgentChargeCodeSdfDataTable Implements ISDFCPService.GetChargeCodeDetails
-            Return Filtered(New DsProAgyBo._AgentChargeCodeSdfDataTable, "qAgentCode", Code)
+            Return Filtered(New DsProAgyBo._AgentChargeCodeSdfDataTable, "qChargeCode", Code)
         End Function
 
         Public Function GetCommChartByAgentComCatNProduct(ByVal AgentComCat As String, ByVal EffectiveDate As Date, ByVal CommAssetClass As String) As DsProAgyBo._AgentCommChartSdfDataTable Implements ISDFCPService.GetCommChartByAgentComCatNProduct
-            Return Filtered(New DsProAgyBo._AgentCommChartSdfDataTable, "qAgentComCat", AgentComCat, "EffectiveDate", EffectiveDate, "qCommAssetClass", CommAssetClass)
+            Return Filtered(New DsProAgyBo._AgentCommChartSdfDataTable, "qAgentComCategory", AgentComCat, "EffectiveDate", EffectiveDate, "qCommAssetClass", CommAssetClass)
         End Function
 
         Public Function GetCommChartByPrimaryKey(ByVal AgentComCat As String, ByVal EffectiveDate As Date, ByVal Rank As String, ByVal CommAssetClass As String) As DsProAgyBo._AgentCommChartSdfDataTable Implements ISDFCPService.GetCommChartByPrimaryKey
-            Return Filtered(New DsProAgyBo._AgentCommChartSdfDataTable, "qAgentComCat", AgentComCat, "EffectiveDate", EffectiveDate, "Rank", Rank, "qCommAssetClass", CommAssetClass)
+            Return Filtered(New DsProAgyBo._AgentCommChartSdfDataTable, "qAgentComCategory", AgentComCat, "EffectiveDate", EffectiveDate, "Rank", Rank, "qCommAssetClass", CommAssetClass)
         End Function
 
         Public Function GetCounterPartyBy2Type(ByVal arg0 As Short, ByVal arg1 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyBy2Type
@@ -263,7 +263,7 @@ Namespace Services
         End Function
 
         Public Function GetDataByAgentCommNStartEndDate(ByVal AgentCom As String, ByVal StartDate As Date, ByVal EndDate As Date) As DsProAgyBo._AgentCampaignSdfDataTable Implements ISDFCPService.GetDataByAgentCommNStartEndDate
-            Return Filtered(New DsProAgyBo._AgentCampaignSdfDataTable, "qAgentComCat", AgentCom, "StartDate", StartDate, "EndDate", EndDate)
+            Return Filtered(New DsProAgyBo._AgentCampaignSdfDataTable, "qAgentComCategory", AgentCom, "StartDate", StartDate, "EndDate", EndDate)
         End Function
 
         Public Function GetDataByCampaignCode(ByVal CampaignCode As String) As DsProAgyBo._AgentCampaignSdfDataTable Implements ISDFCPService.GetDataByCampaignCode
@@ -287,7 +287,7 @@ Namespace Services
         End Function
 
         Public Function GetMasterAgentHstView(ByVal EffectiveDate As Date, ByVal AgentCode As String, ByVal AgentCommCat As String) As DsProAgyBo.pGetAgentMasterHstViewDataTable Implements ISDFCPService.GetMasterAgentHstView
-            Return FilteredFrom("_AgentMasterHst", New DsProAgyBo.pGetAgentMasterHstViewDataTable, "qAgentCode", AgentCode, "qAgentComCat", AgentCommCat)
+            Return FilteredFrom("_AgentMasterHst", New DsProAgyBo.pGetAgentMasterHstViewDataTable, "qAgentCode", AgentCode, "qAgentComCategory", AgentCommCat)
         End Function
 
         Public Function GetMasterAgentSpecialByBaseAgent(ByVal BaseAgent As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterSpecialSdfDataTable Implements ISDFCPService.GetMasterAgentSpecialByBaseAgent
@@ -323,7 +323,7 @@ Namespace Services
         End Function
 
         Public Function GetTrailerCommByDateAgentCommRankNCurr(ByVal EffectiveDate As Date, ByVal AgentCom As String, ByVal Rank As Integer, ByVal Currency As String) As DsProAgyBo._AgentTrailerCommSdfDataTable Implements ISDFCPService.GetTrailerCommByDateAgentCommRankNCurr
-            Return Filtered(New DsProAgyBo._AgentTrailerCommSdfDataTable, "EffectiveDate", EffectiveDate, "qAgentComCat", AgentCom, "Rank", Rank)
+            Return Filtered(New DsProAgyBo._AgentTrailerCommSdfDataTable, "EffectiveDate", EffectiveDate, "qAgentComCategory", AgentCom, "Rank", Rank)
         End Function
 
         Public Function GetUTFFundHouseByCPCode(ByVal CPCode As String) As dsSDFCP.aaUTFFundHouseSdfDataTable Implements ISDFCPService.GetUTFFundHouseByCPCode
@@ -331,7 +331,7 @@ Namespace Services
         End Function
 
         Public Function GetUTFTrailerCommByDateAgentCommNUTFComm(ByVal EffectiveDate As Date, ByVal AgentCommCat As String, ByVal UTFCommCat As String) As DsProAgyBo._AgentUTFTrailerCommSdfDataTable Implements ISDFCPService.GetUTFTrailerCommByDateAgentCommNUTFComm
-            Return Filtered(New DsProAgyBo._AgentUTFTrailerCommSdfDataTable, "qAgentComCat", AgentCommCat)
+            Return Filtered(New DsProAgyBo._AgentUTFTrailerCommSdfDataTable, "qAgentComCategory", AgentCommCat)
         End Function
 
         Public Sub ImportAgentMiscCommTrn(ByVal BtnBrowse As String, ByVal SourceCombox As String) Implements ISDFCPService.ImportAgentMiscCommTrn

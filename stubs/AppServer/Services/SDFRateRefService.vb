@@ -35,7 +35,7 @@ Namespace Services
         End Function
 
         Public Function GetCurrencyByDateCommPrice(ByVal CurrencyDate As Date, ByVal CommodityID As String, ByVal PriceCurrID As String, ByVal FXSource As Integer) As dsSDFRateRef.aaAAACurrencyRateSdfDataTable Implements ISDFRateRefService.GetCurrencyByDateCommPrice
-            Return Filtered(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, "CurrencyDate", CurrencyDate, "qPriceCurrID", PriceCurrID, "FXSource", FXSource)
+            Return Filtered(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, "CurrencyDate", CurrencyDate, "qCommodityCurrID", CommodityID, "qPriceCurrID", PriceCurrID, "FXSource", FXSource)
         End Function
 
         Public Function GetCurrencyPairDetails(ByVal CcyPair As String) As dsSDFRateRef.aaAAACurrencyPairSdfDataTable Implements ISDFRateRefService.GetCurrencyPairDetails

@@ -327,7 +327,19 @@ Namespace Services
         End Function
 
         Public Function GetModelSummary(ByVal qStrategyCode As String) As dsSDFTran.ModelSummaryDataTable Implements ISDFTranService.GetModelSummary
-            Return FilteredFrom("aaAAAStrategyStockSdf", New dsSDFTran.ModelSummaryDataTable, "qStrategyCode", qStrategyCode)
+            ' One summary row of the model's stocks: how many, the percentage they take, and the
+            ' percentage left in cash.
+            Dim summary As New dsSDFTran.ModelSummaryDataTable
+            Dim stocks As dsSDFTran.aaAAAStrategyStockSdfDataTable = Filtered(New dsSDFTran.aaAAAStrategyStockSdfDataTable, "qStrategyCode", qStrategyCode)
+            If stocks.Rows.Count = 0 Then Return summary
+            Dim invested As Decimal = stocks.Rows.Cast(Of DataRow).Sum(Function(r) If(IsDBNull(r("StrategyPercentage")), 0D, CDec(r("StrategyPercentage"))))
+            Dim row As dsSDFTran.ModelSummaryRow = summary.NewModelSummaryRow()
+            row("StockCount") = stocks.Rows.Count.ToString()
+            row("InvestmentPct") = invested
+            row("CashBalance") = 100D - invested
+            summary.Rows.Add(row)
+            summary.AcceptChanges()
+            Return summary
         End Function
 
         Public Function GetStrategyStockByStrategyCode(ByVal qStrategyCode As String) As dsSDFTran.aaAAAStrategyStockSdfDataTable Implements ISDFTranService.GetStrategyStockByStrategyCode

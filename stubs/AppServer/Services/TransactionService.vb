@@ -241,7 +241,14 @@ Namespace Services
         End Sub
 
         Public Function UpdateTransactionBatchID(ByVal DTTrn As DataTable, ByVal BatchID As String, ByRef ErrMsg As String) As Boolean Implements ITransactionService.UpdateTransactionBatchID
-            Save(DTTrn)
+            ' The transactions ticked in the Select column take the batch ID (kept in ContractNote);
+            ' with no ID given one is assigned.
+            Dim sBatchID As String = If(BatchID = "", "BATCH" & DateTime.Now.ToString("yyyyMMddHHmmss"), BatchID)
+            For Each row As DataRow In DTTrn.Rows
+                If row.RowState = DataRowState.Deleted OrElse Not DTTrn.Columns.Contains("Select") OrElse IsDBNull(row("Select")) OrElse Not CBool(row("Select")) Then Continue For
+                If Rows(Table("BoAAAPositionTrn").Clone(), "qEventTrxID", row("qEventTrxID")).Rows.Count = 0 Then Continue For
+                Upsert("BoAAAPositionTrn", 1, "qEventTrxID", row("qEventTrxID"), "ContractNote", sBatchID)
+            Next
             ErrMsg = ""
             Return True
         End Function

@@ -35,8 +35,8 @@ Namespace Services
             Return Store.LookUp(New dsSDFGeneral.GeneralLookUpDataTable, Data, Table, Key, Where, KeyField, OrderBy)
         End Function
 
-        Public Function GetDynamicData(Optional ByVal sql As String = "") As DataTable Implements IUtilityService.GetDynamicData
-            Return New DataTable("DynamicData")
+        Public Function GetDynamicData(Optional ByVal sql As String = "") As dsSDFSystem.sp_DynamicSQLDataTable Implements IUtilityService.GetDynamicData
+            Return New dsSDFSystem.sp_DynamicSQLDataTable
         End Function
 
         Public Function GetColList(ByVal tableName As String) As dsSDFSystem.sp_DynamicSQLDataTable Implements IUtilityService.GetColList

@@ -6,6 +6,14 @@ Imports System.Windows.Forms
 Namespace DevExpress.Utils
     Public Class FlyoutPanel
         Inherits Panel
+        Implements System.ComponentModel.ISupportInitialize
+
+        ' The designer brackets its settings with these; nothing waits on them.
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Private m_ButtonBar As FlowLayoutPanel
 

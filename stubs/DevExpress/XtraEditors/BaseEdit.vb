@@ -114,7 +114,10 @@ Namespace DevExpress.XtraEditors
             m_properties.RaiseEditValueChanging(Me, e)
         End Sub
 
+        ' While the editor's Properties are being initialized (BeginInit .. EndInit) the value set by the
+        ' designer raises no EditValueChanged.
         Protected Overridable Sub OnEditValueChanged(e As EventArgs)
+            If m_properties.IsLoading Then Return
             RaiseEvent EditValueChanged(Me, e)
             m_properties.RaiseEditValueChanged(Me, e)
         End Sub

@@ -90,6 +90,30 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnInnerTextChanged()
         End Sub
 
+        ' Text set by the code is read as a date (in the shown format, else any form the culture
+        ' reads) and becomes the EditValue; blank text clears it. The picker itself only takes
+        ' text in its exact format.
+        Protected Overrides Sub SetText(value As String)
+            Dim d As Date
+            If String.IsNullOrWhiteSpace(value) Then
+                EditValue = Nothing
+            ElseIf Date.TryParseExact(value.Trim(), PickerFormat(), Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, d) OrElse Date.TryParse(value, d) Then
+                EditValue = d
+            End If
+        End Sub
+
+        ' The shown text: blank while there is no date.
+        Public Overrides Property Text As String
+            Get
+                Dim d As Date
+                If Not TryGetDate(m_editValue, d) Then Return ""
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         Private Sub Picker_ValueChanged(sender As Object, e As EventArgs)
             If m_updating > 0 Then Return
             Picker.CustomFormat = PickerFormat()

@@ -12,6 +12,7 @@ Namespace DevExpress.XtraEditors
         ' The item picked; several items may share one value (Nothing, say).
         Private m_index As Integer = -2
         Private m_keepIndex As Boolean
+        Private m_building As Boolean
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemRadioGroup()
@@ -70,8 +71,16 @@ Namespace DevExpress.XtraEditors
             UpdateDisplay()
         End Sub
 
+        ' New items or settings lay the buttons out again; the index that EditValue then names is
+        ' taken as it stands (SelectedIndexChanged follows a change of the value, not of the items).
         Protected Friend Overrides Sub PropertiesChanged()
-            BuildButtons()
+            m_building = True
+            Try
+                BuildButtons()
+            Finally
+                m_building = False
+            End Try
+            m_lastIndex = SelectedIndex
         End Sub
 
         Protected Overrides Sub UpdateDisplay()
@@ -93,7 +102,7 @@ Namespace DevExpress.XtraEditors
 
         Private Sub CheckIndexChanged()
             Dim i As Integer = SelectedIndex
-            If i = m_lastIndex Then Return
+            If i = m_lastIndex OrElse m_building Then Return
             m_lastIndex = i
             RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             Properties.RaiseSelectedIndexChanged(Me, EventArgs.Empty)

@@ -14,5 +14,12 @@ Namespace DevExpress.XtraGrid
             Add(n)
             Return n
         End Function
+
+        ''' <summary>The node of that relation name (Nothing when none).</summary>
+        Default Public Overloads ReadOnly Property Item(relationName As String) As GridLevelNode
+            Get
+                Return Me.FirstOrDefault(Function(n) String.Equals(n.RelationName, relationName, StringComparison.Ordinal))
+            End Get
+        End Property
     End Class
 End Namespace

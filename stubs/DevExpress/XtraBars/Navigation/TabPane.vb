@@ -5,9 +5,17 @@ Imports System.Windows.Forms
 Namespace DevExpress.XtraBars.Navigation
     Public Class TabPane
         Inherits TabControl
+        Implements System.ComponentModel.ISupportInitialize
 
         Public Sub New()
             Pages = New TabPanePageCollection(Me)
+        End Sub
+
+        ' The designer brackets its settings with these; the pane takes them as they come.
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Public ReadOnly Property Pages As TabPanePageCollection

@@ -5,6 +5,14 @@ Imports System.Windows.Forms
 Namespace DevExpress.XtraBars.Navigation
     Public Class TileNavPane
         Inherits ToolStrip
+        Implements System.ComponentModel.ISupportInitialize
+
+        ' The designer brackets its settings with these; nothing waits on them.
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
             MyBase.New()

@@ -14,6 +14,14 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property UseDropDownRowsAsMaxCount As Boolean
         Public ReadOnly Property AppearanceDropDownHeader As New DevExpress.Utils.AppearanceObject()
 
+        ' The settings themselves: callers fill a grid's in-place look-up and a LookUpEdit alike,
+        ' late bound through .Properties (SetCMB).
+        Public ReadOnly Property Properties As RepositoryItemLookUpEdit
+            Get
+                Return Me
+            End Get
+        End Property
+
         ' Makes one column for each field of the data source.
         Public Sub PopulateColumns()
             Columns.Clear()

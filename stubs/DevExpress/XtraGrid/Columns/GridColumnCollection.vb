@@ -105,7 +105,9 @@ Namespace DevExpress.XtraGrid.Columns
             If m_View IsNot Nothing Then m_View.LayoutChanged()
         End Sub
 
+        ' A column stands in the collection once: adding one that is already there leaves it as it is.
         Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)
+            If MyBase.Contains(item) Then Return
             MyBase.InsertItem(index, item)
             item.m_View = m_View
             If item.VisibleIndex = GridColumn.VisibleAtEnd Then SetVisibleIndex(item, Integer.MaxValue)

@@ -26,6 +26,8 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
             If Contains(item) Then Return
             item.m_OwnerBand = m_Band
             MyBase.InsertItem(index, item)
+            ' A column placed under a band belongs to the band's view too.
+            If m_Band.View IsNot Nothing AndAlso Not m_Band.View.Columns.Contains(item) Then m_Band.View.Columns.Add(item)
             If m_Band.View IsNot Nothing Then m_Band.View.LayoutChanged()
         End Sub
 

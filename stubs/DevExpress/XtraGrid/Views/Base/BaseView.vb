@@ -48,10 +48,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ' The list the view shows: for a table or data set bound to the grid, the view of its rows
+        ' (a DataView of DataRowView items), as the callers enumerate and convert it.
         Public ReadOnly Property DataSource As Object
             Get
                 If m_GridControl Is Nothing Then Return Nothing
-                Return m_GridControl.DataSource
+                Dim source As Object = m_GridControl.DataSource
+                If TypeOf source Is IListSource Then Return ListBindingHelper.GetList(source, m_GridControl.DataMember)
+                Return source
             End Get
         End Property
 

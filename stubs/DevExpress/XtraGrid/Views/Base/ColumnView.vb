@@ -1087,9 +1087,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             m_Syncing = True
             Try
                 ApplyViewOptions(g)
-                If g.RowCount <> RowCount Then
+                ' A grid with no columns yet holds no rows (rows are added once the columns are there).
+                Dim rows As Integer = If(g.ColumnCount = 0, 0, RowCount)
+                If g.RowCount <> rows Then
                     If g.IsCurrentCellInEditMode Then g.CancelEdit()
-                    g.RowCount = RowCount
+                    g.RowCount = rows
                 End If
                 g.Invalidate()
             Catch ex As InvalidOperationException

@@ -1,0 +1,108 @@
+Imports System.Reflection
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraBars.Ribbon
+Imports ObreRo
+
+' The main window as Sub Main starts it after sign-in (FormWait, FormMainInstance, Application.Run):
+' its status bar, the warning message the company settings ask for, Add To Quick Access from a
+' right-click on a ribbon item, and Log Out with its confirmation.
+Public Class MainWindowTests
+
+    Private Shared ReadOnly s_MainModule As Type = GetType(FormLogin).Assembly.GetType("ObreRo.MainMdl")
+
+    ''' <summary>What Sub Main does once Authenticate returns True, up to Application.Run.</summary>
+    Private Shared Function StartMainWindow() As FormOnePortFolioMain
+        SignIn()
+        Dim wait As New FormWaiting
+        wait.Show()
+        wait.Visible = False
+        s_MainModule.GetField("FormWait").SetValue(Nothing, wait)
+        Dim main As New FormOnePortFolioMain
+        s_MainModule.GetField("FormMainInstance").SetValue(Nothing, main)
+        Return main
+    End Function
+
+    ''' <summary>Runs the main window while the step runs; the warning message it shows on Load is read and closed.</summary>
+    Private Shared Function RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action) As List(Of String)
+        Dim warnings As New List(Of String)
+        Dim closeWarning As New Timer With {.Interval = 100}
+        AddHandler closeWarning.Tick, Sub()
+                                          For Each warning As FormWarningMessage In Application.OpenForms.OfType(Of FormWarningMessage)().ToArray()
+                                              If Not warning.Visible Then Continue For
+                                              warnings.Add(warning.LbSubTitle.Text & "|" & warning.mmMessage.Text)
+                                              warning.BtnOK.PerformClick()
+                                          Next
+                                      End Sub
+        closeWarning.Start()
+        Answers.Enqueue(DialogResult.Yes)
+        RunModal(main, stepOnMain)
+        closeWarning.Stop()
+        Answers.Clear()
+        Return warnings
+    End Function
+
+    Private Shared Function Caption(ByVal main As FormOnePortFolioMain, ByVal itemName As String) As String
+        Return main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Name = itemName).Caption
+    End Function
+
+    Private Shared Function MenuItemOf(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
+        For Each item As ToolStripMenuItem In items.OfType(Of ToolStripMenuItem)()
+            If item.Name = name Then Return item
+            Dim found As ToolStripMenuItem = MenuItemOf(item.DropDownItems, name)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub TheMainWindowOpensWithTheUserTheServerAndTheHomeTab()
+        Dim main = StartMainWindow()
+        Dim homeTab As String = Nothing
+        RunMainWindow(main, Sub()
+                                Dim tabs = Find(Of DevExpress.XtraTab.XtraTabControl)(main.MdiChildren.Single(Function(f) f.Name = "FormRadarPortFolioMain"), "XtcPortFolio")
+                                homeTab = tabs.TabPages(0).Name
+                            End Sub)
+        Assert.Equal("User: admin", Caption(main, "BSTCurrentUser"))
+        Assert.StartsWith("Server: ", Caption(main, "BSTServer"))
+        Assert.NotEqual("Server: ", Caption(main, "BSTServer"))
+        Assert.StartsWith("Last Login: ", Caption(main, "BSTLastLogin"))
+        Assert.Equal("RadarPortFolioHome", homeTab)
+    End Sub
+
+    <Fact>
+    Public Sub TheWarningMessageShowsTheCompanysTitleAndContent()
+        Dim main = StartMainWindow()
+        Dim warnings = RunMainWindow(main, Sub()
+                                           End Sub)
+        Assert.True(warnings.Count = 1, "messages: " & String.Join(" | ", Messages))
+        Assert.Equal("Test system|This is a test system holding sample data only.", warnings(0))
+    End Sub
+
+    <Fact>
+    Public Sub AddToQuickAccessPutsTheRibbonItemOnTheHomeTab()
+        Dim main = StartMainWindow()
+        Dim tiles As DataTable = Nothing
+        RunMainWindow(main, Sub()
+                                Dim strip = main.RibbonControl.Controls.OfType(Of MenuStrip)().Single()
+                                Dim holiday = MenuItemOf(strip.Items, "BtnRPSetSysHoliday")
+                                ' the user right-clicks the item (the ribbon's right-click on one of its items)
+                                GetType(RibbonControl).GetMethod("OnItemRightClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.RibbonControl, {holiday.Tag})
+                                Dim addItem = main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Caption = "Add To Quick Access")
+                                addItem.PerformClick()
+                                Dim home = main.MdiChildren.Single(Function(f) f.Name = "FormRadarPortFolioMain")
+                                tiles = CType(Find(Of DevExpress.XtraGrid.GridControl)(home, "GrdDashboard").DataSource, DataTable)
+                            End Sub)
+        Assert.Contains(tiles.Rows.Cast(Of DataRow)(), Function(r) CStr(r("ButtonName")) = "BtnRPSetSysHoliday")
+    End Sub
+
+    <Fact>
+    Public Sub LogOutAsksAndClosesTheWindow()
+        Dim main = StartMainWindow()
+        RunMainWindow(main, Sub()
+                                Answers.Enqueue(DialogResult.Yes)
+                                main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Name = "BtnLogOut").PerformClick()
+                            End Sub)
+        Assert.Contains("Confirm Logout?", Messages)
+        Assert.True(main.IsDisposed OrElse Not main.Visible)
+    End Sub
+End Class

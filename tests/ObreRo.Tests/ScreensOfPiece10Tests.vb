@@ -1,0 +1,209 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports FendarenMultilingual
+Imports ObreRo
+
+' The screens that the ribbon handlers of the main form's pieces 10 and 2 open (FormOnePortFolioMain.10.vb,
+' FormOnePortFolioMain.2.vb), each created as its handler creates it, and the screens these open.
+Public Class ScreensOfPiece10Tests
+
+    ' Under Mono a message box's Yes and OK buttons carry DialogResult.None (their click sets the
+    ' result), so "answer Yes/OK" is queued as None: the driver then presses the first such button.
+    Private Shared Sub AnswerYes(Optional ByVal times As Integer = 1)
+        For i As Integer = 1 To times
+            Answers.Enqueue(DialogResult.None)
+        Next
+    End Sub
+
+    Private Shared Function StoreRow(ByVal table As String, ByVal column As String, ByVal value As String) As DataRow
+        Return AppServer.Store.Table(table).Rows.Cast(Of DataRow).FirstOrDefault(Function(r) r.RowState <> DataRowState.Deleted AndAlso Convert.ToString(r(column)) = value)
+    End Function
+
+    ' Opens the list of a look-up with its "..." button, as the user does.
+    Private Shared Sub PressEllipsis(ByVal edit As ButtonEdit)
+        edit.PerformClick(edit.Properties.Buttons.Cast(Of EditorButton).First(Function(b) b.Kind = ButtonPredefines.Ellipsis))
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function View(ByVal root As Control, ByVal gridName As String) As GridView
+        Return CType(Find(Of GridControl)(root, gridName).MainView, GridView)
+    End Function
+
+    ' PORTFOLIO > Transaction > Others > Payment Reference: browse the settlements of an account date,
+    ' key in a payment reference, save; the reference reaches the server and the list is read again.
+    <Fact>
+    Public Sub PaymentReferenceIsKeyedInForTheSettlementsOfADay()
+        SignIn()
+        Dim uc As New UcRPPaymentReference
+        OpenTab(uc, "Payment Reference", Sub()
+                                             Find(Of DateEdit)(uc, "dtpSettleDate").DateTime = New Date(2026, 11, 20)
+                                             Press(uc, "btnListTran")
+                                             Dim gv As GridView = View(uc, "gcSettleTran")
+                                             Assert.Equal(2, gv.RowCount)
+                                             Dim row As Integer = Enumerable.Range(0, gv.RowCount).First(Function(i) CStr(gv.GetRowCellValue(i, "qSettleID")) = "STP10001")
+                                             gv.SetRowCellValue(row, "PaymentRef", "TT-99001")
+                                             Assert.Equal("admin", CStr(gv.GetRowCellValue(row, "KeyInBy")))
+                                             AnswerYes(2)
+                                             Press(uc, "btnSaveSett")
+                                             Assert.Equal(2, View(uc, "gcSettleTran").RowCount)
+                                         End Sub)
+        Assert.Equal("TT-99001", CStr(StoreRow("BoAAASettlementTrn", "qSettleID", "STP10001")("PaymentRef")))
+        Assert.Equal("TT-88120", CStr(StoreRow("BoAAASettlementTrn", "qSettleID", "STP10002")("PaymentRef")))
+    End Sub
+
+    ' PORTFOLIO > Setting > Daily Cycle Setting > Cycle Sequence: a cycle picked from its list shows its
+    ' dates and sequence; the sequence option, current curStep and end-of-day lock changed are saved.
+    <Fact>
+    Public Sub CycleSequenceShowsAndSavesACycle()
+        SignIn()
+        Dim frm As New FormCycleSequence
+        OpenDialog(frm, Sub()
+                            Dim cycle As LookUpEdit = Find(Of LookUpEdit)(frm, "CmbCycle")
+                            cycle.Focus()
+                            PressEllipsis(cycle)
+                            cycle.EditValue = "Cycle 6"
+                            cycle.ClosePopup()
+                            Find(Of ComboBoxEdit)(frm, "cboSequence").Focus()
+                            Application.DoEvents()
+                            Assert.Equal(New Date(2026, 11, 20), Find(Of DateEdit)(frm, "dtpBizDate").DateTime)
+                            Assert.Equal("Sequence 1", Find(Of ComboBoxEdit)(frm, "cboSequence").Text)
+                            Dim curStep As LookUpEdit = Find(Of LookUpEdit)(frm, "cmbCurrSequence")
+                            Assert.Equal("2", curStep.Text)
+                            Find(Of ComboBoxEdit)(frm, "cboSequence").EditValue = "Sequence 2"
+                            Find(Of ComboBoxEdit)(frm, "cboEODLock").EditValue = "True"
+                            PressEllipsis(curStep)
+                            curStep.EditValue = "3"
+                            curStep.ClosePopup()
+                            AnswerYes(2)
+                            Press(frm, "btnSave")
+                        End Sub)
+        Dim saved As DataRow = StoreRow("_aaAAACycleSdf", "qCycle", "5")
+        Assert.Equal("Sequence 2", CStr(saved("OptSeq")))
+        Assert.Equal("3", Convert.ToString(saved("CurSeq")))
+        Assert.True(CBool(saved("EODLock")))
+        Assert.Contains(Class_EN_US.Str_SuccessfullySaved, Messages)
+    End Sub
+
+    ' The GL code screen (nothing in the program opens it; held here as a tab would hold it): New opens
+    ' the fields, an account type that exists and a product code with a letter are refused, the codes
+    ' are built from the map library and the product code, Save adds them to the chart of accounts,
+    ' Cancel empties the fields.
+    <Fact>
+    Public Sub GLCodeScreenBuildsAndSavesTheCodesOfANewAccountType()
+        SignIn()
+        Dim uc As New UcRPGLCodeSdf
+        OpenTab(uc, "GL Code", Sub()
+                                   Press(uc, "btnNew")
+                                   Dim accType As TextEdit = Find(Of TextEdit)(uc, "txtAccType")
+                                   Dim description As TextEdit = Find(Of TextEdit)(uc, "txtDescription")
+                                   accType.Focus()
+                                   accType.Text = "EQLOCAL"
+                                   description.Focus()
+                                   Application.DoEvents()
+                                   Assert.Contains("EQLOCAL" & Class_EN_US.Str_AlreadyExist, Messages)
+                                   accType.Text = "P10ACC"
+                                   description.Focus()
+                                   Application.DoEvents()
+                                   description.Text = "Piece ten equities"
+                                   Find(Of TextEdit)(uc, "txtInvType").Text = "EQT"
+                                   Find(Of TextEdit)(uc, "txtProdCode").Text = "2a"
+                                   Assert.Contains(Class_EN_US.Str_InvalidProductTypeCode, Messages)
+                                   Assert.Equal("", Find(Of TextEdit)(uc, "txtProdCode").Text)
+                                   Find(Of TextEdit)(uc, "txtProdCode").Text = "25"
+                                   Assert.Equal("51025", Find(Of TextEdit)(uc, "txtCost").Text)
+                                   Assert.Equal("53125", Find(Of TextEdit)(uc, "txtCTUnFXGnL").Text)
+                                   AnswerYes()
+                                   Press(uc, "btnSave")
+                                   Assert.Equal("", accType.Text)
+                                   accType.Text = "P10TMP"
+                                   Press(uc, "btnCancel")
+                                   Assert.Equal("", accType.Text)
+                               End Sub)
+        Dim chart As DataRow() = AppServer.Store.Table("BoAAAGLChartSdf").Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("Description")) = "Piece ten equities").ToArray()
+        Assert.Contains(chart, Function(r) CStr(r("qGLCode")) = "51025" AndAlso Not CBool(r("ValGL")))
+        Assert.Contains(chart, Function(r) CStr(r("qGLCode")) = "53125" AndAlso CBool(r("ValGL")))
+    End Sub
+
+    ' PORTFOLIO > Daily Cycle Processes > Check Utilities > Price Change Check: Load lists the price
+    ' changes of the dates and counts them against each limit.
+    <Fact>
+    Public Sub PriceChangeCheckCountsTheChangesOverEachLimit()
+        SignIn()
+        Dim uc As New UcRPPriceChangeCheck
+        OpenTab(uc, "Price Change Check", Sub()
+                                              Press(uc, "btnLoad")
+                                              Dim changes As GridView = View(uc, "gcPriceChange")
+                                              Assert.Equal(2, changes.RowCount)
+                                              Dim limits As DataTable = CType(Find(Of GridControl)(uc, "gcPriceChgLimit").DataSource, DataTable)
+                                              Dim before As DataRow = limits.Rows.Cast(Of DataRow).First(Function(r) CStr(r("ABFCorpEvent")) = "BC")
+                                              Assert.Equal(1D, CDec(before("Counts")))
+                                              Assert.Equal(7.06D, CDec(before("Max")))
+                                              Assert.Equal(-1D, CDec(before("Min")))
+                                          End Sub)
+    End Sub
+    Private Shared Function CreateListScreen(ByVal screen As String) As Control
+        Select Case screen
+            Case "UCBankAcc" : Return New UCBankAcc
+            Case "UcRAClientStatusList" : Return New UcRAClientStatusList
+            Case "UcRARiskyRegionList" : Return New UcRARiskyRegionList
+            Case "UcBRILEBEXCuFundSdfList" : Return New UcBRILEBEXCuFundSdfList
+            Case "UcBRILEBEXCuFundPoolAssignList" : Return New UcBRILEBEXCuFundPoolAssignList
+            Case "UcRAAMLAlgoParam" : Return New UcRAAMLAlgoParam
+            Case "UCRAAMLCompositeRule" : Return New UCRAAMLCompositeRule
+        End Select
+        Throw New ArgumentException(screen)
+    End Function
+
+    ' The list screens of the setting and AML groups (Bank Accounts, Client Status, Risky Region,
+    ' Umbrella Fund Pool List and Assign, AML Breach Parameter, AML Rules Combination): each lists the
+    ' server's rows of its table when its tab opens.
+    <Theory>
+    <InlineData("UCBankAcc", "Bank Accounts", "qBankAccNo", "BANKAC02")>
+    <InlineData("UcRAClientStatusList", "Client Status", "StatusType", "WATCH")>
+    <InlineData("UcRARiskyRegionList", "Risky Region", "qCountryID", "KP")>
+    <InlineData("UcBRILEBEXCuFundSdfList", "Umbrella Fund Pool List", "uFundCode", "UF02")>
+    <InlineData("UcBRILEBEXCuFundPoolAssignList", "Umbrella Fund Pool Assign", "qFundCode", "FUND02")>
+    <InlineData("UcRAAMLAlgoParam", "AML Breach Parameter", "qBreachCode", "LARGECASH")>
+    <InlineData("UCRAAMLCompositeRule", "AML Rules Combination", "CompositeRuleCode", "CR01")>
+    Public Sub ListScreenShowsTheServersRows(ByVal screen As String, ByVal title As String, ByVal column As String, ByVal value As String)
+        SignIn()
+        Dim uc As Control = CreateListScreen(screen)
+        OpenTab(uc, title, Sub()
+                               Dim gv As GridView = View(uc, "GridData")
+                               Assert.Contains(value, Enumerable.Range(0, gv.RowCount).Select(Function(i) Convert.ToString(gv.GetRowCellValue(i, column))))
+                           End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    ' The derivative event screen's Set Underlying dialog (FormDevEvtNUnderlyingSdf, opened by
+    ' UcRPDEVEventMngt's btnSetUL): a structured product picked shows its details; Add Underlying adds
+    ' a tab for each underlying, and closing the last one removes it.
+    <Fact>
+    Public Sub UnderlyingTabsAreAddedAndClosed()
+        SignIn()
+        Dim frm As New FormDevEvtNUnderlyingSdf
+        OpenDialog(frm, Sub()
+                            Dim stock As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(frm, "cmbStockCode1")
+                            stock.Focus()
+                            stock.SetMyValue("P10SP01")
+                            Find(Of Button)(frm, "btnAddUL").Focus()
+                            Application.DoEvents()
+                            Assert.Equal("ELN Banks Oct 2026", Find(Of Control)(frm, "meStockName").Text)
+                            Dim tabs As DevExpress.XtraTab.XtraTabControl = Find(Of DevExpress.XtraTab.XtraTabControl)(frm, "xtcUL")
+                            Assert.Equal(2, tabs.TabPages.Count)
+                            Press(frm, "btnAddUL")
+                            Press(frm, "btnAddUL")
+                            Assert.Equal(4, tabs.TabPages.Count)
+                            Assert.Same(tabs.TabPages(3), tabs.SelectedTabPage)
+                            Assert.NotNull(Find(Of FendarenControls.FendarenLookUpEdit)(tabs.TabPages(3), "cmbULCode3"))
+                            ' The user closes the last underlying's tab (a middle click on its header).
+                            Dim header As System.Drawing.Rectangle = tabs.GetTabRect(3)
+                            Dim click As New MouseEventArgs(MouseButtons.Middle, 1, header.Left + header.Width \ 2, header.Top + header.Height \ 2, 0)
+                            GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tabs, {click})
+                            Assert.Equal(3, tabs.TabPages.Count)
+                        End Sub)
+        Assert.Empty(Messages)
+    End Sub
+End Class

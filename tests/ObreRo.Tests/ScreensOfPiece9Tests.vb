@@ -1,0 +1,248 @@
+Imports DevExpress.XtraEditors
+Imports FendarenServiceRef
+
+' The screens opened by the ribbon handlers of FormOnePortFolioMain.9.vb, each created as its handler
+' creates it, driven through its own editors and buttons against the application server stand-in.
+Public Class ScreensOfPiece9Tests
+
+    ' A value date of its own per run, so rows saved by one run are not met by the next.
+    Private Shared Function UniqueDate() As Date
+        Return New Date(2030, 1, 1).AddDays(New Random().Next(0, 3000))
+    End Function
+
+    ' Runs the step on the first shown window of type T (a dialog the screen opens with ShowDialog).
+    Private Shared Sub WhenShown(Of T As Form)(ByVal stepOnForm As Action(Of T))
+        Dim poll As New Timer With {.Interval = 100}
+        AddHandler poll.Tick, Sub()
+                                  Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                  If shown Is Nothing Then Return
+                                  poll.Stop()
+                                  stepOnForm(shown)
+                              End Sub
+        poll.Start()
+    End Sub
+
+    Private Shared Sub PressTool(ByVal root As Control, ByVal stripName As String, ByVal buttonName As String)
+        Find(Of ToolStrip)(root, stripName).Items(buttonName).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub UtfStockPriceAddsRowsForEachFundSavesThePricesAndListsThemAgain()
+        SignIn()
+        Dim oUC As New ObreRo.UcUTFStockPrice
+        Dim valueDate As Date = UniqueDate()
+        Dim listed As DataTable = Nothing
+        Dim savedCodes As New List(Of String)
+        OpenTab(oUC, "UTF Stock Price", Sub()
+                                            Find(Of DateEdit)(oUC, "dtpValueDate").EditValue = valueDate
+                                            ' A new row needs a fund house.
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbIFundHouse").SetMyValue("")
+                                            Press(oUC, "btnNew")
+                                            Assert.Contains("Please select Fund House before add new row.", Messages)
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbIFundHouse").SetMyValue("ALL")
+                                            Press(oUC, "btnNew")
+                                            Dim rows As DataTable = CType(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice").DataSource, DataTable)
+                                            Assert.True(rows.Rows.Count >= 2)
+                                            For i As Integer = 0 To rows.Rows.Count - 1
+                                                rows.Rows(i)("BuyPrice") = 1.25 + i
+                                                rows.Rows(i)("RedeemPrice") = 1.2 + i
+                                                savedCodes.Add(CStr(rows.Rows(i)("qStockCode")))
+                                            Next
+                                            Press(oUC, "btnSave")
+                                            listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice").DataSource, DataTable)
+                                        End Sub)
+        Assert.Contains("Saved!", Messages)
+        For i As Integer = 0 To savedCodes.Count - 1
+            Dim stored = FendarenServices.RadarUTFService.GetUnitPricesTrnbyStockValuedate(savedCodes(i), valueDate)
+            Assert.Equal(1, stored.Rows.Count)
+            Assert.Equal(1.25 + i, CDbl(stored(0).BuyPrice), 6)
+        Next
+        ' After saving, the screen lists the prices of that date again from the server.
+        Assert.Equal(savedCodes.Count, listed.Rows.Count)
+        Assert.Equal(1.25, CDbl(listed.Select("qStockCode = '" & savedCodes(0) & "'")(0)("BuyPrice")), 6)
+    End Sub
+
+    <Fact>
+    Public Sub EInvoiceCounterPartyListAddsACounterPartyThroughItsEntryFormAndListsIt()
+        SignIn()
+        Dim UCCouterParty As ObreRo.UCEInvoiceCPList
+        UCCouterParty = New ObreRo.UCEInvoiceCPList
+        Dim code As String = "CP" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim blockedMessages As Integer = -1
+        Dim listed As DataTable = Nothing
+        OpenTab(UCCouterParty, "E-Invoice Counter Party Screen",
+                Sub()
+                    WhenShown(Of ObreRo.FormEInvoiceCP)(
+                        Sub(entry)
+                            Find(Of TextEdit)(entry, "txtCPCode").Text = code
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "CmbMSIC").SetMyValue("01111")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "CmbIdentity").SetMyValue("BRN")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "CmbCountryCode").SetMyValue("MYS")
+                            ' The name is required: nothing is saved without it.
+                            Press(entry, "BtnSave")
+                            blockedMessages = Messages.Count
+                            Assert.True(entry.Visible)
+                            Find(Of MemoEdit)(entry, "txtCPName").Text = "Counter Party " & code
+                            Find(Of TextEdit)(entry, "TxtTINNo").Text = "C2584563200"
+                            Press(entry, "BtnSave")
+                        End Sub)
+                    PressTool(Find(Of ObreRo.GridUC)(UCCouterParty, "GridUC1"), "ToolStripMain", "BtnNew1")
+                    listed = CType(Find(Of ObreRo.GridUC)(UCCouterParty, "GridUC1")._Grid.DataSource, DataTable)
+                End Sub)
+        Assert.Equal(0, blockedMessages)
+        Dim stored = FendarenServices.RadarPortFolioService.GetEInvoiceCPByCPCode(code)
+        Assert.Equal(1, stored.Rows.Count)
+        Assert.Equal("Counter Party " & code, stored(0).CounterPartyName)
+        Assert.Equal("C2584563200", stored(0).TIN)
+        Assert.Equal("admin", stored(0).KeyInBy)
+        Assert.Single(listed.Select("CounterPartyCode = '" & code & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub UtfDealEntryEnquiryListsTheOrdersOfTheDatesAndTransactionType()
+        SignIn()
+        Dim uc As New ObreRo.UCRPUTFDealEntryScr
+        Dim all As DataTable = Nothing
+        Dim purchases As DataTable = Nothing
+        OpenTab(uc, "UTF Deal Entry Screen",
+                Sub()
+                    Find(Of DateEdit)(uc, "dtpEStartDate").EditValue = New Date(2026, 2, 16)
+                    Find(Of DateEdit)(uc, "dtpEEndDate").EditValue = New Date(2026, 2, 17)
+                    Press(uc, "btnEnquiry")
+                    all = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcOrderList").DataSource, DataTable)
+                    Find(Of ComboBoxEdit)(uc, "cmbETrnCode").Text = "Purchase"
+                    Press(uc, "btnEnquiry")
+                    purchases = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcOrderList").DataSource, DataTable)
+                End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"UTFTRNP901", "UTFTRNP902"}, all.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qUTFTrnID"))).OrderBy(Function(id) id).ToArray())
+        Assert.All(all.Rows.Cast(Of DataRow), Sub(r) Assert.False(CBool(r("Select"))))
+        Assert.Equal({"UTFTRNP901"}, purchases.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qUTFTrnID"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SpecialIndexRateAddsRatesSavesThemAndListsTheDateAgain()
+        SignIn()
+        Dim UCRSPSetting As New ObreRo.UCSpIndexIntRate
+        Dim valueDate As Date = UniqueDate()
+        Dim benchmark As String = "KLIBOR" & valueDate.ToString("yyMMdd")
+        Dim blocked As Object = "not read"
+        Dim listed As DataTable = Nothing
+        OpenTab(UCRSPSetting, "Special Index Rate",
+                Sub()
+                    Find(Of DateEdit)(UCRSPSetting, "dtpStartDate").EditValue = valueDate
+                    Find(Of DateEdit)(UCRSPSetting, "dtpEndDate").EditValue = valueDate
+                    ' A rate needs its benchmark.
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UCRSPSetting, "cmbBenchmark").SetMyValue("")
+                    Find(Of TextEdit)(UCRSPSetting, "txtRate").Text = "3.15"
+                    Press(UCRSPSetting, "BtnAdd")
+                    blocked = Find(Of DevExpress.XtraGrid.GridControl)(UCRSPSetting, "gcSPRate").DataSource
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UCRSPSetting, "cmbBenchmark").SetMyValue(benchmark)
+                    Press(UCRSPSetting, "BtnAdd")
+                    Press(UCRSPSetting, "btnSave")
+                    listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCRSPSetting, "gcSPRate").DataSource, DataTable)
+                End Sub)
+        Assert.Null(blocked)
+        Assert.Contains("Saved!", Messages)
+        Dim stored = FendarenServices.CALSAVORateRefService.GetSpIndexRate(benchmark, valueDate, valueDate)
+        Assert.Equal(1, stored.Rows.Count)
+        Assert.Equal(3.15, CDbl(stored(0)("Rate")), 6)
+        ' After saving, the screen lists the rates of the dates and benchmark chosen again.
+        Assert.Single(listed.Select("qIndexBenchmark = '" & benchmark & "'"))
+        Assert.Empty(FendarenServices.CALSAVORateRefService.GetSpIndexRate(benchmark, valueDate.AddDays(1), valueDate.AddDays(9)).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub BatchNoAllocationListsTransactionsAndGivesTheTickedOnesTheBatchId()
+        SignIn()
+        Dim ucBatchNoAlloc As New ObreRo.UCRPBatchNoAllocation
+        Dim batchID As String = "B9-" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim tranID As String = Nothing
+        Dim listedCount As Integer = 0
+        Dim relisted As DataTable = Nothing
+        OpenTab(ucBatchNoAlloc, "Batch No. Allocation",
+                Sub()
+                    Press(ucBatchNoAlloc, "btnRefresh")
+                    Dim listed As DataTable = CType(Find(Of DevExpress.XtraGrid.GridControl)(ucBatchNoAlloc, "GridControlEdit").DataSource, DataTable)
+                    listedCount = listed.Rows.Count
+                    tranID = listed.Rows.Cast(Of DataRow).Select(Function(r) r("qEventTrxID").ToString()).Where(Function(id) id <> "").GroupBy(Function(id) id).First(Function(g) g.Count() = 1).Key
+                    listed.Select("qEventTrxID = '" & tranID & "'")(0)("Select") = True
+                    ' A batch ID is asked for unless it is assigned automatically.
+                    Press(ucBatchNoAlloc, "BtnSave")
+                    Find(Of TextEdit)(ucBatchNoAlloc, "txtBatchID").Text = batchID
+                    Press(ucBatchNoAlloc, "BtnSave")
+                    relisted = CType(Find(Of DevExpress.XtraGrid.GridControl)(ucBatchNoAlloc, "GridControlEdit").DataSource, DataTable)
+                End Sub)
+        Assert.True(listedCount >= 2)
+        Assert.Equal({"Please insert self define Batch ID before save or check auto assign batch id.", "Transaction batch id updated as " & batchID}, Messages.ToArray())
+        ' Only the ticked transaction takes the batch ID, and the screen lists it so.
+        Assert.Equal(batchID, CStr(relisted.Select("qEventTrxID = '" & tranID & "'")(0)("ContractNote")))
+        Assert.Single(relisted.Select("ContractNote = '" & batchID & "'"))
+        Assert.All(relisted.Rows.Cast(Of DataRow), Sub(r) Assert.False(CBool(r("Select"))))
+    End Sub
+
+    <Fact>
+    Public Sub CovenantListAddsACovenantThroughItsDetailsFormAndListsIt()
+        SignIn()
+        Dim ucLodCovenant As ObreRo.UcRAGLodCovenant
+        ucLodCovenant = New ObreRo.UcRAGLodCovenant
+        Dim code As String = "COV" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim detailMessages As String() = Nothing
+        Dim listed As DataTable = Nothing
+        OpenTab(ucLodCovenant, "Agent's Covenant",
+                Sub()
+                    WhenShown(Of ObreRo.FormRAGLodCovenantDetails)(
+                        Sub(details)
+                            ' A covenant needs its code.
+                            Press(details, "btnSave")
+                            Find(Of TextEdit)(details, "txtCovenantCode").Text = code
+                            Find(Of TextEdit)(details, "txtBranch").Text = "Kuala Lumpur"
+                            Press(details, "btnSave")
+                            detailMessages = Messages.ToArray()
+                            details.Close()
+                        End Sub)
+                    PressTool(ucLodCovenant, "ToolStrip1", "BtnNew")
+                    listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(ucLodCovenant, "Grid_Data").DataSource, DataTable)
+                End Sub)
+        Assert.Equal({"Please enter Covenant Code", "Data Save successfully"}, detailMessages)
+        Dim stored = FendarenServices.LodgementService.Lod_Covenants_GetByFilter(code, "")
+        Assert.Equal(1, stored.Rows.Count)
+        Assert.Equal("Kuala Lumpur", stored(0).Branch)
+        Assert.Equal("admin", stored(0).LastKeyInBy)
+        ' Back on the list, every covenant is listed, the new one among them.
+        Assert.Single(listed.Select("CovenantCode = '" & code & "'"))
+        Assert.Equal(FendarenServices.LodgementService.Lod_Covenants_GetByFilter("", "").Rows.Count, listed.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ClientViewRecordsAServiceCallForTheFundAndClearsTheEntry()
+        SignIn()
+        Dim ucClientView As New ObreRo.UcUTFClientView
+        Dim caller As String = "Caller " & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim blockedMessages As Integer = -1
+        Dim callerAfter As String = Nothing
+        OpenTab(ucClientView, "Client View Screen",
+                Sub()
+                    Find(Of TextEdit)(ucClientView, "txtCaller").Text = caller
+                    Find(Of ComboBoxEdit)(ucClientView, "cmbType").Text = "Tel"
+                    Find(Of ComboBoxEdit)(ucClientView, "cmbActionRequired").SelectedIndex = 0
+                    Find(Of MemoEdit)(ucClientView, "txtRemarks").Text = "Asked for the redemption proceeds"
+                    ' With no fund chosen nothing is recorded.
+                    Find(Of FendarenControls.FendarenLookUpEdit)(ucClientView, "CmbFundCode").SetMyValue("")
+                    Press(ucClientView, "btnSave")
+                    blockedMessages = Messages.Count
+                    Find(Of FendarenControls.FendarenLookUpEdit)(ucClientView, "CmbFundCode").SetMyValue("FUND01")
+                    Press(ucClientView, "btnSave")
+                    callerAfter = Find(Of TextEdit)(ucClientView, "txtCaller").Text
+                End Sub)
+        Assert.Equal(0, blockedMessages)
+        Assert.Equal({"Service Saved"}, Messages.ToArray())
+        Assert.Equal("", callerAfter)
+        Dim stored As DataRow() = AppServer.Store.Table("aaServiceView").Select("Caller = '" & caller & "'")
+        Assert.Single(stored)
+        Assert.Equal("FUND01", CStr(stored(0)("qFundCode")))
+        Assert.Equal("Tel", CStr(stored(0)("Type")))
+        Assert.True(CBool(stored(0)("ActionRequired")))
+    End Sub
+
+End Class
