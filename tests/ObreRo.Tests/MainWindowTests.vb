@@ -105,4 +105,19 @@ Public Class MainWindowTests
         Assert.Contains("Confirm Logout?", Messages)
         Assert.True(main.IsDisposed OrElse Not main.Visible)
     End Sub
+
+    <Fact>
+    Public Sub TheAllocationButtonsOfTheBrokerPagesOpenTheAllocationScreen()
+        Dim main = StartMainWindow()
+        Dim titles As New List(Of String)
+        RunMainWindow(main, Sub()
+                                Dim tabs = Find(Of DevExpress.XtraTab.XtraTabControl)(main.MdiChildren.Single(Function(f) f.Name = "FormRadarPortFolioMain"), "XtcPortFolio")
+                                For Each name As String In {"BtnRPBEQTAllocation", "BtnRPBDISAllocation"}
+                                    main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Name = name).PerformClick()
+                                    Dim page = tabs.SelectedTabPage
+                                    titles.Add(page.Text & ":" & page.Controls(0).GetType().Name)
+                                Next
+                            End Sub)
+        Assert.Equal({"EQT Allocation:UcRSAllocation", "Discretionary Allocation:UcRSAllocation"}, titles)
+    End Sub
 End Class
