@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of v_BoAAAPositionMstHstRow)
 
             Public Sub New()
-                MyBase.New("v_BoAAAPositionMstHst", "AccruedInterest", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Decimal), "MaturityDate", GetType(DateTime), "ParcelID", GetType(String), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "qBankAccNo", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "UnitFaceValue", GetType(Decimal), "chkUplift", GetType(String))
+                MyBase.New("v_BoAAAPositionMstHst", "AccruedInterest", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Decimal), "MaturityDate", GetType(DateTime), "ParcelID", GetType(String), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "qBankAccNo", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "UnitFaceValue", GetType(Decimal))
             End Sub
 
             Public Function Newv_BoAAAPositionMstHstRow() As v_BoAAAPositionMstHstRow
