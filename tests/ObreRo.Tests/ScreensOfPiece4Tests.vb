@@ -19,29 +19,14 @@ Public Class ScreensOfPiece4Tests
         Return -1
     End Function
 
-    ' Presses a button whose code asks a Yes/No question, answering Yes. (Mono's message box gives
-    ' its Yes button no DialogResult, so the queued answer alone can't find it: it is found by its
-    ' text as soon as the box is up.)
+    ' Presses a button whose code asks a Yes/No question, answering Yes.
     Private Shared Sub PressAnsweringYes(ByVal root As Control, ByVal buttonName As String)
         AnsweringYes(Sub() Press(root, buttonName))
     End Sub
 
     Private Shared Sub AnsweringYes(ByVal userAction As Action)
         Answers.Enqueue(DialogResult.Yes)
-        Dim answer As EventHandler = Sub()
-                                         For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                             If Not open.GetType().Name.Contains("MessageBox") Then Continue For
-                                             Dim yesButton As Button = open.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-                                             If yesButton Is Nothing Then Continue For
-                                             Dim textField As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                             If textField IsNot Nothing Then Messages.Add(CStr(textField.GetValue(open)))
-                                             Answers.Clear()
-                                             yesButton.PerformClick()
-                                         Next
-                                     End Sub
-        AddHandler Application.Idle, answer
         userAction()
-        RemoveHandler Application.Idle, answer
         Answers.Clear()
     End Sub
 

@@ -227,7 +227,6 @@ Public Class ScreensOfPiece8Tests
     ''' <summary>OpenTab, with a failure of the step (an assertion) carried out of the window's message loop.</summary>
     Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
         m_Failure = Nothing
-        WarmUpMessageBox()
         OpenTab(screen, title, Sub() Guarded(stepOnScreen))
         Rethrow()
     End Sub
@@ -235,20 +234,8 @@ Public Class ScreensOfPiece8Tests
     ''' <summary>OpenDialog, with a failure of the step carried out likewise.</summary>
     Private Shared Sub Dialog(ByVal form As Form, ByVal stepOnDialog As Action)
         m_Failure = Nothing
-        WarmUpMessageBox()
         OpenDialog(form, Sub() Guarded(stepOnDialog))
         Rethrow()
-    End Sub
-
-    Private Shared m_WarmedUp As Boolean
-
-    ''' <summary>Shows and answers one message box before any screen is up: the first box of a run is slow
-    ''' to come up, and Reply must be the first to see the boxes a screen shows.</summary>
-    Private Shared Sub WarmUpMessageBox()
-        If m_WarmedUp Then Return
-        m_WarmedUp = True
-        Reply(DialogResult.OK)
-        MessageBox.Show("Warm-up", "Warm-up", MessageBoxButtons.OK)
     End Sub
 
     Private Shared Sub Guarded(ByVal stepToRun As Action)
@@ -349,27 +336,6 @@ Public Class ScreensOfPiece8Tests
     Private Shared Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
         Return root.Controls.Cast(Of Control).SelectMany(Function(c) (New Control() {c}).Concat(AllControls(c)))
     End Function
-
-    ''' <summary>Answers the next message box with the button of that name. Mono's message box sets the
-    ''' form's result from its buttons' Click, the buttons carry no DialogResult of their own.</summary>
-    Private Shared Sub Reply(ByVal answer As DialogResult)
-        ' Lets the driver's own answering tick, overdue after a slow step, pass before the box is up.
-        Application.DoEvents()
-        Dim poll As New Timer With {.Interval = 10}
-        AddHandler poll.Tick, Sub()
-                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                      If Not open.GetType().Name.Contains("MessageBox") Then Continue For
-                                      Dim button As Button = open.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "").Equals(answer.ToString(), StringComparison.OrdinalIgnoreCase))
-                                      If button Is Nothing Then Continue For
-                                      poll.Stop()
-                                      Dim textField As FieldInfo = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                      Messages.Add(If(textField IsNot Nothing, CStr(textField.GetValue(open)), open.Text))
-                                      button.PerformClick()
-                                      Return
-                                  Next
-                              End Sub
-        poll.Start()
-    End Sub
 
     ''' <summary>Runs the step on the next dialog of that type the screen shows (once it is up).</summary>
     Private Shared Sub OnDialog(Of T As Form)(ByVal stepOnDialog As Action(Of T))
