@@ -4,20 +4,6 @@ Imports ObreRo
 ' The screens the ribbon handlers of FormOnePortFolioMain.6.vb open, each created as its handler creates it.
 Public Class ScreensOfPiece6Tests
 
-    ''' <summary>Runs the step once on the first shown form of type T that the screen opens (a dialog
-    ''' opened from a button of the screen), while the test waits in the screen's own button.</summary>
-    Private Shared Sub OnDialog(Of T As Form)(ByVal stepOnDialog As Action(Of T))
-        Dim watch As New Timer With {.Interval = 100}
-        AddHandler watch.Tick, Sub()
-                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                   If dialog Is Nothing OrElse Not dialog.Visible Then Return
-                                   watch.Stop()
-                                   stepOnDialog(dialog)
-                                   If dialog.Visible Then dialog.Close()
-                               End Sub
-        watch.Start()
-    End Sub
-
     Private Shared Function Listed(ByVal grid As GridUC, ByVal column As String) As List(Of String)
         Return CType(grid._Grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(column))).ToList()
     End Function
@@ -32,7 +18,7 @@ Public Class ScreensOfPiece6Tests
         Dim stillOpenWithoutCode As Boolean = False
         OpenTab(uc, "Borrower", Sub()
                                     Assert.Contains("BORROW01", Listed(uc.GridUC1, "qBorrowerCode"))
-                                    OnDialog(Of FormRLBorrowerSdf)(Sub(f)
+                                    WhenShown(Of FormRLBorrowerSdf)(Sub(f)
                                                                         f.txtBorrowerName.Text = "Test Borrower"
                                                                         f.txtAddress.Text = "1 Jalan Test"
                                                                         f.txtContactPerson.Text = "Ali"
@@ -61,7 +47,7 @@ Public Class ScreensOfPiece6Tests
         Dim loadedCode As String = Nothing
         OpenTab(uc, "Security Agent", Sub()
                                           uc.GridUC1._GridView.FocusedRowHandle = Listed(uc.GridUC1, "qSecAgentCode").IndexOf("SECAGE22")
-                                          OnDialog(Of FormRLSecAgentSdf)(Sub(f)
+                                          WhenShown(Of FormRLSecAgentSdf)(Sub(f)
                                                                               loadedCode = f.txtSecAgentCode.Text
                                                                               f.txtSecAgentName.Text = name
                                                                               f.btnSave.PerformClick()

@@ -2,19 +2,6 @@
 ' create them, against the application server stand-in.
 Public Class ScreensOfPiece7Tests
 
-    ' Runs the step once on the first shown window of type T (a dialog the screen opens modally).
-    Private Shared Sub WhenShown(Of T As Form)(ByVal stepOnForm As Action(Of T))
-        Dim watch As New Timer With {.Interval = 150}
-        AddHandler watch.Tick, Sub()
-                                   Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                   If shown Is Nothing Then Return
-                                   watch.Stop()
-                                   stepOnForm(shown)
-                                   If shown.Visible Then shown.Close()
-                               End Sub
-        watch.Start()
-    End Sub
-
     Private Shared Function StoreRows(ByVal table As String, ByVal filter As String) As DataRow()
         Return AppServer.Store.Table(table).Select(filter)
     End Function

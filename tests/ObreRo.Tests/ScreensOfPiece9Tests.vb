@@ -10,18 +10,6 @@ Public Class ScreensOfPiece9Tests
         Return New Date(2030, 1, 1).AddDays(New Random().Next(0, 3000))
     End Function
 
-    ' Runs the step on the first shown window of type T (a dialog the screen opens with ShowDialog).
-    Private Shared Sub WhenShown(Of T As Form)(ByVal stepOnForm As Action(Of T))
-        Dim poll As New Timer With {.Interval = 100}
-        AddHandler poll.Tick, Sub()
-                                  Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                  If shown Is Nothing Then Return
-                                  poll.Stop()
-                                  stepOnForm(shown)
-                              End Sub
-        poll.Start()
-    End Sub
-
     Private Shared Sub PressTool(ByVal root As Control, ByVal stripName As String, ByVal buttonName As String)
         Find(Of ToolStrip)(root, stripName).Items(buttonName).PerformClick()
     End Sub

@@ -73,6 +73,20 @@ Public Module UiDriver
         RunModal(dialog, stepOnDialog)
     End Sub
 
+    ''' <summary>Runs the step once on the first shown window of type T (a dialog the screen opens with
+    ''' ShowDialog), then closes it if the step left it open.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal stepOnForm As Action(Of T))
+        Dim watch As New Timer With {.Interval = 100}
+        AddHandler watch.Tick, Sub()
+                                   Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                   If shown Is Nothing Then Return
+                                   watch.Stop()
+                                   stepOnForm(shown)
+                                   If shown.Visible Then shown.Close()
+                               End Sub
+        watch.Start()
+    End Sub
+
     Public Function Find(Of T As Control)(ByVal root As Control, ByVal name As String) As T
         For Each child As Control In root.Controls
             If String.Equals(child.Name, name, StringComparison.OrdinalIgnoreCase) AndAlso TypeOf child Is T Then Return CType(child, T)
