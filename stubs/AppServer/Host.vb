@@ -32,8 +32,6 @@ Public Class Host
             Dim debug As ServiceDebugBehavior = serviceHost.Description.Behaviors.Find(Of ServiceDebugBehavior)()
             debug.IncludeExceptionDetailInFaults = True
             debug.HttpHelpPageEnabled = False
-            ' Calls run on the host's own threads, never through the opener's context (a client's UI thread in-process).
-            serviceHost.Description.Behaviors.Find(Of ServiceBehaviorAttribute)().UseSynchronizationContext = False
             serviceHost.Open()
             s_Hosts.Add(serviceHost)
         Next
