@@ -216,9 +216,9 @@ Partial Module ModClientUtility
     End Function
     Friend Function GetControlByName(v_sName As String, v_CtrlParent As Control) As Control
         For Each Ctrl In v_CtrlParent.Controls
-            ' Only the control name is upper-cased, so the caller must pass v_sName in upper case.
-            ' Only direct children are searched, and the first match wins.
-            If UCase(Ctrl.name) = v_sName Then
+            ' The names are compared case-insensitively. Only direct children are searched, and the
+            ' first match wins.
+            If UCase(Ctrl.name) = UCase(v_sName) Then
                 Return Ctrl
             End If
         Next

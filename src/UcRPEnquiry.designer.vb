@@ -96,11 +96,11 @@ Partial Class UcRPEnquiry
     Friend WithEvents DateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
     Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
 
-    Private labelLoading As System.Windows.Forms.Label
+    Private labelLoading As New System.Windows.Forms.Label
     Private DsQuery As System.Data.DataSet
     Private filterString As String
     Private multiPStr As String
-    Private MultiPForm As System.Windows.Forms.Form
+    Private MultiPForm As New System.Windows.Forms.Form
     Private itemType As String
     Private Shared mainThreadId As Integer
     Private strSPName As String

@@ -15,7 +15,7 @@ Partial Public Module FendarenServices
     Private s_UserName As String
     Private s_Password As String
 
-    ''' <summary>The binding of every service: plain HTTP with large message limits.</summary>
+    ''' <summary>The binding of every service: plain HTTP with large message limits, one connection a call.</summary>
     Public Function CreateBinding() As Binding
         Dim binding As New BasicHttpBinding()
         binding.MaxReceivedMessageSize = Integer.MaxValue
@@ -28,7 +28,13 @@ Partial Public Module FendarenServices
         binding.ReaderQuotas.MaxNameTableCharCount = Integer.MaxValue
         binding.SendTimeout = TimeSpan.FromMinutes(10)
         binding.ReceiveTimeout = TimeSpan.FromMinutes(10)
-        Return binding
+        ' Each call on a connection of its own: under Mono a request sent on a kept-alive connection
+        ' is now and then never answered.
+        Dim custom As New CustomBinding(binding)
+        custom.Elements.Find(Of HttpTransportBindingElement)().KeepAliveEnabled = False
+        custom.SendTimeout = binding.SendTimeout
+        custom.ReceiveTimeout = binding.ReceiveTimeout
+        Return custom
     End Function
 
     ''' <summary>Creates each shared client anew on BaseWebServiceAddress.</summary>

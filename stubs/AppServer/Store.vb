@@ -1,6 +1,7 @@
 ' Stand-in for the application server's database: one in-memory DataSet loaded from Data/*.xml.
 Imports System.Globalization
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports System.Xml
 
 ''' <summary>
@@ -215,22 +216,53 @@ Public Module Store
     ''' <summary>
     ''' A look-up list: the fields ("A|B|..."; "*" for every field) of the store table's rows that
     ''' meet the criteria (a condition the store can't read is left out) and whose key field (the
-    ''' first field unless named) starts with the key, sorted by orderBy or the key field.
+    ''' first field unless named) starts with the key, sorted by orderBy (a column, then ASC or DESC)
+    ''' or the key field. A field may be written "Name=Expression", where the expression is a column,
+    ''' a quoted text or a number (an expression the store can't work out is left out), and columns
+    ''' may carry the one-letter alias of their table ("A.qFundCode"). The table may be a join ("T1 A Inner Join T2 C On
+    ''' A.x=C.y ..."): the rows of the first table get the columns of the row each joined store table
+    ''' matches on its equalities (an inner join drops a row with none; a joined function is left out).
+    ''' A date in quotes in the criteria is compared as the store keeps dates.
     ''' </summary>
     Public Function LookUp(Of T As DataTable)(ByVal result As T, ByVal fieldList As String, ByVal tableName As String, ByVal key As String, ByVal criteria As String, ByVal keyField As String, ByVal orderBy As String) As T
         SyncLock s_Lock
-            Dim source As DataTable = Table(tableName)
-            Dim fields As String() = If(fieldList, "").Split("|"c).Select(Function(f) f.Trim()).Where(Function(f) source.Columns.Contains(f)).ToArray()
-            If If(fieldList, "").Trim() = "*" Then fields = source.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray()
-            If String.IsNullOrEmpty(keyField) AndAlso fields.Length > 0 Then keyField = fields(0)
-            For Each field As String In fields
-                If Not result.Columns.Contains(field) Then result.Columns.Add(field, source.Columns(field).DataType)
+            Dim source As DataTable = LookUpSource(tableName)
+            ' Each field: its name, the column it reads (Nothing for a constant) and the constant.
+            Dim fields As New List(Of Tuple(Of String, String, Object))
+            For Each entry As String In If(fieldList, "").Split("|"c)
+                Dim name As String = entry.Trim()
+                Dim expression As String = name
+                Dim equals As Integer = name.IndexOf("="c)
+                If equals > 0 Then
+                    expression = name.Substring(equals + 1).Trim()
+                    name = name.Substring(0, equals).Trim()
+                End If
+                name = Unaliased(name).Trim("["c, "]"c)
+                expression = Unaliased(expression)
+                Dim number As Decimal
+                If name = "" Then Continue For
+                If source.Columns.Contains(expression) Then
+                    fields.Add(Tuple.Create(name, expression, CObj(Nothing)))
+                ElseIf equals > 0 AndAlso expression.Length >= 2 AndAlso expression.StartsWith("'") AndAlso expression.EndsWith("'") Then
+                    fields.Add(Tuple.Create(name, CStr(Nothing), CObj(expression.Substring(1, expression.Length - 2).Replace("''", "'"))))
+                ElseIf equals > 0 AndAlso Decimal.TryParse(expression, NumberStyles.Number, CultureInfo.InvariantCulture, number) Then
+                    fields.Add(Tuple.Create(name, CStr(Nothing), If(number = Decimal.Truncate(number) AndAlso Math.Abs(number) <= Integer.MaxValue, CObj(CInt(number)), CObj(number))))
+                End If
+            Next
+            If If(fieldList, "").Trim() = "*" Then fields = source.Columns.Cast(Of DataColumn).Select(Function(c) Tuple.Create(c.ColumnName, c.ColumnName, CObj(Nothing))).ToList()
+            If String.IsNullOrEmpty(keyField) Then keyField = fields.Where(Function(f) f.Item2 IsNot Nothing).Select(Function(f) f.Item2).FirstOrDefault()
+            For Each field In fields
+                If Not result.Columns.Contains(field.Item1) Then result.Columns.Add(field.Item1, If(field.Item2 IsNot Nothing, source.Columns(field.Item2).DataType, field.Item3.GetType()))
             Next
             ' A key field may name several columns ("qAgentCode|AgentName"): the key is looked for in each.
-            Dim keyFields As String() = If(keyField, "").Split("|"c).Select(Function(f) f.Trim()).Where(Function(f) source.Columns.Contains(f)).ToArray()
+            Dim keyFields As String() = If(keyField, "").Split("|"c).Select(Function(f) Unaliased(f.Trim())).Where(Function(f) source.Columns.Contains(f)).ToArray()
+            ' The order is a column, optionally followed by ASC or DESC ("Event_Time DESC").
+            Dim order As Match = Regex.Match(Unaliased(If(orderBy, "").Trim()), "^\[?(\w+)\]?(\s+(ASC|DESC))?$", RegexOptions.IgnoreCase)
+            Dim sort As String = If(keyFields.Length > 0, keyFields(0), "")
+            If order.Success AndAlso source.Columns.Contains(order.Groups(1).Value) Then sort = "[" & order.Groups(1).Value & "]" & order.Groups(2).Value
             Dim found As DataRow()
             Try
-                found = source.Select(If(criteria, ""), If(String.IsNullOrEmpty(orderBy) OrElse Not source.Columns.Contains(orderBy), If(keyFields.Length > 0, keyFields(0), ""), orderBy))
+                found = source.Select(StoreCondition(criteria), sort)
             Catch ex As Exception
                 found = source.Select()
             End Try
@@ -238,13 +270,85 @@ Public Module Store
                 If Not String.IsNullOrEmpty(key) AndAlso keyFields.Length > 0 AndAlso Not keyFields.Any(Function(f) If(Text(row(f)), "").StartsWith(key.Trim().TrimEnd("%"c), StringComparison.OrdinalIgnoreCase)) Then Continue For
                 Dim target As DataRow = result.NewRow()
                 For Each column As DataColumn In result.Columns
-                    If source.Columns.Contains(column.ColumnName) Then target(column) = ToType(row(column.ColumnName), column.DataType)
+                    Dim field = fields.FirstOrDefault(Function(f) f.Item1 = column.ColumnName)
+                    If field IsNot Nothing Then
+                        target(column) = ToType(If(field.Item2 IsNot Nothing, row(field.Item2), field.Item3), column.DataType)
+                    ElseIf source.Columns.Contains(column.ColumnName) Then
+                        target(column) = ToType(row(column.ColumnName), column.DataType)
+                    End If
                 Next
                 result.Rows.Add(target)
             Next
             result.AcceptChanges()
             Return result
         End SyncLock
+    End Function
+
+    ''' <summary>A column name without the one-letter alias of its table ("A.qFundCode" gives qFundCode).</summary>
+    Private Function Unaliased(ByVal name As String) As String
+        Return Regex.Replace(name, "^[A-Za-z]\.(?=[A-Za-z_\[])", "")
+    End Function
+
+    ''' <summary>
+    ''' The criteria as the store's Select reads them: without the tables' one-letter aliases, and
+    ''' with each date in quotes written as the store keeps dates (2026-12-14T00:00:00).
+    ''' </summary>
+    Private Function StoreCondition(ByVal criteria As String) As String
+        Dim condition As String = Regex.Replace(If(criteria, ""), "(?<![\w'])[A-Za-z]\.(?=[A-Za-z_])", "")
+        condition = Regex.Replace(condition, "'([^']*)'", Function(m)
+                                                              Dim value As Date
+                                                              If Regex.IsMatch(m.Groups(1).Value, "^\s*\d{1,4}[-/ ]([A-Za-z]{3,9}|\d{1,2})[-/ ]\d{1,4}(\s.*)?$") AndAlso Date.TryParse(m.Groups(1).Value, value) Then Return "'" & Text(value) & "'"
+                                                              Return m.Value
+                                                          End Function)
+        Return condition.Trim()
+    End Function
+
+    ''' <summary>
+    ''' The table a look-up reads: the store table of that name, or for a join ("T1 A Inner Join T2 C
+    ''' On A.x = C.y ...") a copy of the first table's rows with the columns of the rows they join.
+    ''' </summary>
+    Private Function LookUpSource(ByVal tableName As String) As DataTable
+        Dim name As String = If(tableName, "").Trim()
+        Dim joinWord As String = "\s(?:inner\s+|left\s+(?:outer\s+)?)?join\s"
+        Dim parts As String() = Regex.Split(name, joinWord, RegexOptions.IgnoreCase)
+        Dim kinds As MatchCollection = Regex.Matches(name, joinWord, RegexOptions.IgnoreCase)
+        If kinds.Count = 0 AndAlso Not Regex.IsMatch(name, "^\S+\s+[A-Za-z]$") Then Return Table(name)
+
+        Dim tables As List(Of String) = parts.ToList()
+        Dim first As String = tables(0).Trim().Split({" "c}, StringSplitOptions.RemoveEmptyEntries)(0)
+        Dim joined As DataTable = Table(first).Copy()
+        For i As Integer = 1 To tables.Count - 1
+            Dim part As Match = Regex.Match(tables(i).Trim(), "^(\S+)\s+([A-Za-z])\s+on\s+(.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            If Not part.Success OrElse part.Groups(1).Value.Contains("(") Then Continue For
+            Dim other As DataTable = Table(Regex.Replace(part.Groups(1).Value, "^dbo\.", "", RegexOptions.IgnoreCase))
+            Dim joinAlias As String = part.Groups(2).Value
+            ' Each equality of the join pairs a column of the rows so far with one of the joined table.
+            Dim pairs As New List(Of String())
+            For Each equality As Match In Regex.Matches(part.Groups(3).Value, "([A-Za-z])\.(\w+)\s*=\s*([A-Za-z])\.(\w+)")
+                If equality.Groups(3).Value.Equals(joinAlias, StringComparison.OrdinalIgnoreCase) Then
+                    pairs.Add({equality.Groups(2).Value, equality.Groups(4).Value})
+                ElseIf equality.Groups(1).Value.Equals(joinAlias, StringComparison.OrdinalIgnoreCase) Then
+                    pairs.Add({equality.Groups(4).Value, equality.Groups(2).Value})
+                End If
+            Next
+            If pairs.Count = 0 OrElse pairs.Any(Function(p) Not joined.Columns.Contains(p(0)) OrElse Not other.Columns.Contains(p(1))) Then Continue For
+            Dim inner As Boolean = Not kinds(i - 1).Value.Trim().StartsWith("left", StringComparison.OrdinalIgnoreCase)
+            Dim added As New List(Of DataColumn)
+            For Each column As DataColumn In other.Columns
+                If Not joined.Columns.Contains(column.ColumnName) Then added.Add(joined.Columns.Add(column.ColumnName, column.DataType))
+            Next
+            For Each row As DataRow In joined.Rows.Cast(Of DataRow).ToArray()
+                Dim match As DataRow = other.Rows.Cast(Of DataRow).FirstOrDefault(Function(o) o.RowState <> DataRowState.Deleted AndAlso pairs.All(Function(p) Not IsDBNull(row(p(0))) AndAlso Same(o(p(1)), Text(row(p(0))))))
+                If match Is Nothing Then
+                    If inner Then joined.Rows.Remove(row)
+                Else
+                    For Each column As DataColumn In added
+                        row(column) = match(column.ColumnName)
+                    Next
+                End If
+            Next
+        Next
+        Return joined
     End Function
 
     ''' <summary>The S_Value of the company setting (_Setting row) of that name, "" when none.</summary>

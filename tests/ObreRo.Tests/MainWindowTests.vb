@@ -36,6 +36,7 @@ Public Class MainWindowTests
         closeWarning.Start()
         Answers.Enqueue(DialogResult.Yes)
         RunModal(main, stepOnMain)
+        StopDashboard(main)
         closeWarning.Stop()
         Answers.Clear()
         Return warnings

@@ -13,6 +13,14 @@ Public Module UiDriver
 
     Private m_ServerPort As Integer
 
+    ''' <summary>What a WhenShown step threw.</summary>
+    Private m_ShownFailure As Exception
+
+
+
+    ''' <summary>The message boxes answered (two timers may see one box before it closes).</summary>
+    Private ReadOnly m_Answered As New HashSet(Of Form)
+
     ''' <summary>Starts the application server stand-in once, on a free port, and returns its address.</summary>
     Public Function ServerAddress() As String
         If m_ServerPort = 0 Then
@@ -64,8 +72,24 @@ Public Module UiDriver
         SignIn()
         Dim host As New ObreRo.FormRadarPortFolioMain
         host.AddUC(screen, title)
-        RunModal(host, stepOnScreen)
+        Try
+            RunModal(host, stepOnScreen)
+        Finally
+            StopDashboard(host)
+        End Try
     End Sub
+
+    ''' <summary>The home tab of a closed window refreshes its dashboard from a worker every 5 minutes,
+    ''' on controls gone by then: its loop is ended (the worker leaves when it next wakes).</summary>
+    Public Sub StopDashboard(ByVal window As Control)
+        For Each home As ObreRo.UcRPMain In All(window).OfType(Of ObreRo.UcRPMain)()
+            GetType(ObreRo.UcRPMain).GetField("iBgWLoop", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(home, 0)
+        Next
+    End Sub
+
+    Private Function All(ByVal root As Control) As IEnumerable(Of Control)
+        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) (New Control() {c}).Concat(All(c)))
+    End Function
 
     ''' <summary>Shows a dialog as its ribbon handler does (ShowDialog), signed in, while the step runs.</summary>
     Public Sub OpenDialog(ByVal dialog As Form, ByVal stepOnDialog As Action)
@@ -81,7 +105,12 @@ Public Module UiDriver
                                    Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                                    If shown Is Nothing Then Return
                                    watch.Stop()
-                                   stepOnForm(shown)
+                                   Try
+                                       stepOnForm(shown)
+                                   Catch ex As Exception
+                                       ' carried to the end of RunModal, as a failure of its own step
+                                       If m_ShownFailure Is Nothing Then m_ShownFailure = ex
+                                   End Try
                                    If shown.Visible Then shown.Close()
                                End Sub
         watch.Start()
@@ -117,6 +146,8 @@ Public Module UiDriver
         answer.Start()
         form.ShowDialog()
         answer.Stop()
+        If failure Is Nothing Then failure = m_ShownFailure
+        m_ShownFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception("The step failed: " & failure.Message, failure)
     End Sub
 
@@ -136,6 +167,11 @@ Public Module UiDriver
     Private Sub AnswerMessageBoxes()
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If open.GetType().Name.Contains("MessageBox") AndAlso open.Visible AndAlso Not open.Disposing AndAlso Not open.IsDisposed Then
+                ' a box answered already and still up is closed again, keeping its answer
+                If Not m_Answered.Add(open) Then
+                    open.Close()
+                    Continue For
+                End If
                 Dim textField As FieldInfo = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(textField IsNot Nothing, CStr(textField.GetValue(open)), open.Text))
                 Dim answerButton As Button = Nothing

@@ -6,7 +6,7 @@ Namespace RS_CALSAVOTran
             Inherits FendarenDataTable(Of aaAAAAmlaRelatedPartiesRow)
 
             Public Sub New()
-                MyBase.New("aaAAAAmlaRelatedParties", "Designation", GetType(String), "EffectiveDate", GetType(DateTime), "Fullname", GetType(String), "Principal", GetType(Decimal), "RpType", GetType(String), "ShareHeld", GetType(String), "nric", GetType(String))
+                MyBase.New("aaAAAAmlaRelatedParties", "Designation", GetType(String), "EffectiveDate", GetType(DateTime), "Fullname", GetType(String), "Principal", GetType(String), "RpType", GetType(String), "ShareHeld", GetType(String), "nric", GetType(String))
             End Sub
 
             Public Function NewaaAAAAmlaRelatedPartiesRow() As aaAAAAmlaRelatedPartiesRow
@@ -48,11 +48,11 @@ Namespace RS_CALSAVOTran
                 End Set
             End Property
 
-            Public Property Principal As Decimal
+            Public Property Principal As String
                 Get
-                    Return GetValue(Of Decimal)("Principal")
+                    Return GetValue(Of String)("Principal")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("Principal") = value
                 End Set
             End Property

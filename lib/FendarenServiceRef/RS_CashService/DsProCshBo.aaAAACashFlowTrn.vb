@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of aaAAACashFlowTrnRow)
 
             Public Sub New()
-                MyBase.New("aaAAACashFlowTrn", "AmountSC", GetType(Decimal), "Selection", GetType(String), "SettlementLegFlag", GetType(String), "StockCurrency", GetType(String), "Type", GetType(String), "qCshID", GetType(String), "qFundCode", GetType(String), "qTranID", GetType(String), "qTrnCode", GetType(String))
+                MyBase.New("aaAAACashFlowTrn", "AmountSC", GetType(Decimal), "SettlementLegFlag", GetType(String), "StockCurrency", GetType(String), "Type", GetType(String), "qCshID", GetType(String), "qFundCode", GetType(String), "qTranID", GetType(String), "qTrnCode", GetType(String))
             End Sub
 
             Public Function NewaaAAACashFlowTrnRow() As aaAAACashFlowTrnRow

@@ -6,7 +6,7 @@ Namespace RS_OmgeoAdapter
             Inherits FendarenDataTable(Of FoBndPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("FoBndPositionTrn", "qFundCode", GetType(String), "qStockCode", GetType(String), "OmgeoFlag", GetType(String))
+                MyBase.New("FoBndPositionTrn", "qBndTrnID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "OmgeoFlag", GetType(String))
             End Sub
 
             Public Function NewFoBndPositionTrnRow() As FoBndPositionTrnRow
@@ -20,6 +20,15 @@ Namespace RS_OmgeoAdapter
             Friend Sub New(ByVal builder As DataRowBuilder)
                 MyBase.New(builder)
             End Sub
+
+            Public Property qBndTrnID As String
+                Get
+                    Return GetValue(Of String)("qBndTrnID")
+                End Get
+                Set(ByVal value As String)
+                    Me("qBndTrnID") = value
+                End Set
+            End Property
 
             Public Property qFundCode As String
                 Get

@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of FoCshBufferSettingSdfRow)
 
             Public Sub New()
-                MyBase.New("FoCshBufferSettingSdf", "BufferAbsolute", GetType(String), "BufferPercentage", GetType(String))
+                MyBase.New("FoCshBufferSettingSdf", "qFundCode", GetType(String), "BufferAbsolute", GetType(String), "BufferPercentage", GetType(String), "KeyInDate", GetType(DateTime), "KeyInBy", GetType(String))
             End Sub
 
             Public Function NewFoCshBufferSettingSdfRow() As FoCshBufferSettingSdfRow

@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of aaAAAYieldCurveHstRow)
 
             Public Sub New()
-                MyBase.New("aaAAAYieldCurveHst", "qBenchmarkCode", GetType(String), "TenorYr", GetType(Double), "ValueDate", GetType(DateTime), "Yield", GetType(Int32))
+                MyBase.New("aaAAAYieldCurveHst", "qBenchmarkCode", GetType(String), "TenorYr", GetType(Double), "ValueDate", GetType(DateTime), "Yield", GetType(Double))
                 SetPrimaryKey("ValueDate", "qBenchmarkCode", "TenorYr")
             End Sub
 
@@ -53,11 +53,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property Yield As Integer
+            Public Property Yield As Double
                 Get
-                    Return GetValue(Of Integer)("Yield")
+                    Return GetValue(Of Double)("Yield")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Double)
                     Me("Yield") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of _RptMailListRow)
 
             Public Sub New()
-                MyBase.New("_RptMailList", "Email", GetType(String), "MailGroup", GetType(String), "sType", GetType(String), "vaDesc", GetType(String))
+                MyBase.New("_RptMailList", "MailGroup", GetType(String), "vaDesc", GetType(String), "Email", GetType(String), "sType", GetType(String))
             End Sub
 
             Public Function New_RptMailListRow() As _RptMailListRow

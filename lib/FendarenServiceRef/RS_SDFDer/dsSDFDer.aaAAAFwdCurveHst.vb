@@ -6,7 +6,7 @@ Namespace RS_SDFDer
             Inherits FendarenDataTable(Of aaAAAFwdCurveHstRow)
 
             Public Sub New()
-                MyBase.New("aaAAAFwdCurveHst", "Bid", GetType(String), "BidCPDelta", GetType(String), "BidSLDelta", GetType(String), "CurrencyPair", GetType(String), "Day", GetType(String), "GC", GetType(String), "Offer", GetType(String), "OfferCPDelta", GetType(String), "OfferSLDelta", GetType(String), "Source", GetType(String), "ValueDate", GetType(DateTime), "qCurrencyPair", GetType(String))
+                MyBase.New("aaAAAFwdCurveHst", "Bid", GetType(String), "BidCPDelta", GetType(String), "BidSLDelta", GetType(String), "CurrencyPair", GetType(String), "Day", GetType(String), "Offer", GetType(String), "OfferCPDelta", GetType(String), "OfferSLDelta", GetType(String), "Source", GetType(String), "ValueDate", GetType(DateTime), "qCurrencyPair", GetType(String))
             End Sub
 
             Public Function NewaaAAAFwdCurveHstRow() As aaAAAFwdCurveHstRow

@@ -6,7 +6,7 @@ Namespace RS_SDFDer
             Inherits FendarenDataTable(Of aaDerCurHedgeRatioSdfRow)
 
             Public Sub New()
-                MyBase.New("aaDerCurHedgeRatioSdf", "HedgeCurrency", GetType(String), "MaxHedgeRatio", GetType(Int32), "MinHedgeRatio", GetType(Int32), "qFundCode", GetType(String))
+                MyBase.New("aaDerCurHedgeRatioSdf", "HedgeCurrency", GetType(String), "MaxHedgeRatio", GetType(Decimal), "MinHedgeRatio", GetType(Decimal), "qFundCode", GetType(String))
                 SetPrimaryKey("qFundCode", "HedgeCurrency")
             End Sub
 
@@ -35,20 +35,20 @@ Namespace RS_SDFDer
                 End Set
             End Property
 
-            Public Property MaxHedgeRatio As Integer
+            Public Property MaxHedgeRatio As Decimal
                 Get
-                    Return GetValue(Of Integer)("MaxHedgeRatio")
+                    Return GetValue(Of Decimal)("MaxHedgeRatio")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("MaxHedgeRatio") = value
                 End Set
             End Property
 
-            Public Property MinHedgeRatio As Integer
+            Public Property MinHedgeRatio As Decimal
                 Get
-                    Return GetValue(Of Integer)("MinHedgeRatio")
+                    Return GetValue(Of Decimal)("MinHedgeRatio")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("MinHedgeRatio") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_SDFTran
             Inherits FendarenDataTable(Of aaAAAStrategySdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAAStrategySdf", "qStrategyCode", GetType(String))
+                MyBase.New("aaAAAStrategySdf", "qStrategyCode", GetType(String), "StrategyName", GetType(String))
             End Sub
 
             Public Function NewaaAAAStrategySdfRow() As aaAAAStrategySdfRow

@@ -34,7 +34,7 @@ Namespace RS_Security
         <OperationContract()>
         Sub User_Role_ReportPermission_RefreshData()
         <OperationContract()>
-        Sub User_Role_ReportPermission_Update(ByVal dt As dsClSecurity._User_Role_ReportPermission_GetDataDataTable)
+        Sub User_Role_ReportPermission_Update(ByVal dt As DataTable)
     End Interface
 
 End Namespace

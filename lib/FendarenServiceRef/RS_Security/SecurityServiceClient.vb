@@ -68,7 +68,7 @@ Namespace RS_Security
             Channel.User_Role_ReportPermission_RefreshData()
         End Sub
 
-        Public Sub User_Role_ReportPermission_Update(ByVal dt As dsClSecurity._User_Role_ReportPermission_GetDataDataTable) Implements ISecurityService.User_Role_ReportPermission_Update
+        Public Sub User_Role_ReportPermission_Update(ByVal dt As DataTable) Implements ISecurityService.User_Role_ReportPermission_Update
             Channel.User_Role_ReportPermission_Update(dt)
         End Sub
 

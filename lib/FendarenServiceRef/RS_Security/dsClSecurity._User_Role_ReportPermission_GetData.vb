@@ -6,7 +6,7 @@ Namespace RS_Security
             Inherits FendarenDataTable(Of _User_Role_ReportPermission_GetDataRow)
 
             Public Sub New()
-                MyBase.New("_User_Role_ReportPermission_GetData", "qRoleID", GetType(String), "qRptID", GetType(String), "RptName", GetType(String), "Permission", GetType(Boolean))
+                MyBase.New("_User_Role_ReportPermission_GetData", "qRoleID", GetType(String), "ReportType", GetType(String), "qRepID", GetType(String), "RepDesc", GetType(String), "ParentId", GetType(String), "IsAllowed", GetType(Boolean))
             End Sub
 
             Public Function New_User_Role_ReportPermission_GetDataRow() As _User_Role_ReportPermission_GetDataRow
@@ -30,30 +30,30 @@ Namespace RS_Security
                 End Set
             End Property
 
-            Public Property qRptID As String
+            Public Property qRepID As String
                 Get
-                    Return GetValue(Of String)("qRptID")
+                    Return GetValue(Of String)("qRepID")
                 End Get
                 Set(ByVal value As String)
-                    Me("qRptID") = value
+                    Me("qRepID") = value
                 End Set
             End Property
 
-            Public Property RptName As String
+            Public Property RepDesc As String
                 Get
-                    Return GetValue(Of String)("RptName")
+                    Return GetValue(Of String)("RepDesc")
                 End Get
                 Set(ByVal value As String)
-                    Me("RptName") = value
+                    Me("RepDesc") = value
                 End Set
             End Property
 
-            Public Property Permission As Boolean
+            Public Property IsAllowed As Boolean
                 Get
-                    Return GetValue(Of Boolean)("Permission")
+                    Return GetValue(Of Boolean)("IsAllowed")
                 End Get
                 Set(ByVal value As Boolean)
-                    Me("Permission") = value
+                    Me("IsAllowed") = value
                 End Set
             End Property
         End Class

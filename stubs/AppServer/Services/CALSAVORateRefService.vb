@@ -16,7 +16,9 @@ Namespace Services
         End Sub
 
         Public Function SPIndexRateUpload(ByVal p1 As String, ByVal Upload As String, ByVal dtRateGrid As DataTable) As String Implements ICALSAVORateRefService.SPIndexRateUpload
-            Return ""
+            ' The uploaded rows (value date, benchmark, rate) become index rates of their dates.
+            dtRateGrid.TableName = "BoAAASpIndexIntRateTrn"
+            Return Save(dtRateGrid) & " rate(s) uploaded."
         End Function
 
     End Class

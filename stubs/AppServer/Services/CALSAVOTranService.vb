@@ -7,7 +7,7 @@ Namespace Services
         Implements ICALSAVOTranService
 
         Public Function GetAmlaRelatedPartiesByPrincipalRpTypeFullname(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String) As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable Implements ICALSAVOTranService.GetAmlaRelatedPartiesByPrincipalRpTypeFullname
-            Return Rows(New dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable)
+            Return Rows(New dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable, "Principal", p1, "RpType", p2, "Fullname", p3)
         End Function
 
         Public Sub UpdateAmlaRelatedParties(ByVal DT As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable) Implements ICALSAVOTranService.UpdateAmlaRelatedParties

@@ -52,9 +52,25 @@ Namespace Services
             Save(Capital)
         End Sub
 
+        ''' <summary>
+        ''' The requests of the screen's grid still Pending become withdrawal requests waiting for
+        ''' approval (W, no batch yet), each with a new temporary ID; rows the screen cancelled stay out.
+        ''' </summary>
         Public Function UploadCYDATRAWithdrawal(ByVal Capital As DataTable, ByRef Count As Integer) As Boolean Implements ICapitalService.UploadCYDATRAWithdrawal
-            Save(Capital)
-            Count = Capital.Rows.Count
+            Dim noDate As New Date(3000, 1, 1)
+            Count = 0
+            For Each row As DataRow In Capital.Rows
+                If row.RowState = DataRowState.Deleted OrElse Not String.Equals(Text(row("Status")), "Pending", StringComparison.OrdinalIgnoreCase) Then Continue For
+                Dim tempID As Long = Table("TmpCYDATRAWithdrawalProcess").Rows.Cast(Of DataRow)().Select(Function(r) CLng(Val(Text(r("qTempTrnID"))))).DefaultIfEmpty(0).Max() + 1
+                Insert("TmpCYDATRAWithdrawalProcess", "qTempTrnID", tempID.ToString(), "qBatchID", "N/A", "Status", "W",
+                       "qFundCode", row("qFundCode"), "NotificationDate", row("NotificationDate"), "Type", row("Type"), "Remarks", If(Text(row("Remark")), ""),
+                       "GrossProceed", row("Amount"), "NetProceed", row("Amount"), "SettCurr", row("SettCurr"), "PayCurr", row("PayCurr"),
+                       "Inactive", If(Text(row("Inactive")), "false"),
+                       "ExpMngFee", row("ExpMngFee"), "ExpCustFee", row("ExpCustFee"), "ExpPerformanceFee", row("ExpPerformanceFee"),
+                       "ExpBankCharges", row("ExpBankCharges"), "ExpMaintenanceFee", row("ExpMaintenanceFee"), "ExpWrapFee", row("ExpWrapFee"),
+                       "GenFeeDate", "1-1-3000", "ProcessDate", noDate, "ReportDateOne", noDate, "ReportDateTwo", noDate, "ChequeNo", "", "ChequeDate", noDate)
+                Count += 1
+            Next
             Return True
         End Function
 

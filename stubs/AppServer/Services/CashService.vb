@@ -83,8 +83,9 @@ Namespace Services
             Return Filtered(Table("BoAAAPositionMstHst").Clone())
         End Function
 
+        ''' <summary>The cash flows of the stock currency (all currencies when none is given) and of the fund (a LIKE pattern).</summary>
         Public Function GetCashFlowTrnByBizDateNStockCurr(ByVal Currency As String, ByVal BoBizDate As Date, ByVal arg2 As Integer, ByVal Fundcode As String, ByVal g_CurrentCompanyID As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements ICashService.GetCashFlowTrnByBizDateNStockCurr
-            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "qFundCode", Fundcode, "qCompanyID", g_CurrentCompanyID)
+            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "qFundCode", Fundcode, "qCompanyID", g_CurrentCompanyID, "StockCurrency", If(String.IsNullOrEmpty(Currency), Nothing, Currency))
         End Function
 
         Public Function GetCashHoldingByFundGrpCode(ByVal FundGrpCode As String) As DsProGenBo.v_BoAAAPositionMstHstDataTable Implements ICashService.GetCashHoldingByFundGrpCode
@@ -173,8 +174,10 @@ Namespace Services
             Return True
         End Function
 
+        ''' <summary>Sets the settlement leg flag of the stored cash flow; False when no cash flow has that ID.</summary>
         Public Function UpdateCashFlowTrn(ByVal qCshID As String, ByVal SettlementLegFlag As Integer) As Boolean Implements ICashService.UpdateCashFlowTrn
-            Return True
+            If Rows(New DataTable("aaAAACashFlowTrn"), "qCshID", qCshID).Rows.Count = 0 Then Return False
+            Return Upsert("aaAAACashFlowTrn", 1, "qCshID", qCshID, "SettlementLegFlag", SettlementLegFlag)
         End Function
 
         Public Sub UploadBankChargestoMJ(ByVal DT2 As DsProCshBo.sp_CalcBankChargesDataTable, ByVal SettleDate As Date, ByVal CompanyID As String, ByVal GlobalCurr As String, ByVal TrnCode As String) Implements ICashService.UploadBankChargestoMJ

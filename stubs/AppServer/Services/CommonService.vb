@@ -52,13 +52,15 @@ Namespace Services
         End Sub
 
         Public Function GetAuditLogLastCyberBOS(ByVal GetBoBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable Implements ICommonService.GetAuditLogLastCyberBOS
-            Return Rows(New dsSDFGeneral.aaAAAAuditLogDataTable)
+            ' The latest entry AuditLogManual wrote for the CyberBOS import.
+            Return RowsSorted(New dsSDFGeneral.aaAAAAuditLogDataTable, "ActionDate DESC", "Module", "CYBERBOS")
         End Function
 
         Public Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal p4 As String) Implements ICommonService.AddProcessLog
         End Sub
 
         Public Sub AuditLogManual(ByVal insert As String, ByVal p2 As String, ByVal p3 As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String) Implements ICommonService.AuditLogManual
+            Store.Insert("aaAAAAuditLog", "ActionType", insert, "TableName", p2, "StatementValues", p3, "Module", cyberbos, "U_ID", u_id, "IP_Address", GetIPAddress, "ActionDate", Date.Now)
         End Sub
 
         Public Function ExecuteSP(ByVal spName As String, ByVal paramList As String()) As DataSet Implements ICommonService.ExecuteSP

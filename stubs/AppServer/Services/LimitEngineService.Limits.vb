@@ -13,7 +13,8 @@ Namespace Services
         End Function
 
         Public Function GetBreachAprTrnByAdditionalLimitRequestList(ByVal TradeDate As Date) As DsProRskMo._FoAAABreachAprTrnDataTable Implements ILimitEngineService.GetBreachAprTrnByAdditionalLimitRequestList
-            Return Filtered(New DsProRskMo._FoAAABreachAprTrnDataTable, "BreachType", "DAL", "TradeDate", TradeDate.Date)
+            ' The requests still waiting (P): an approved (A) or rejected (C) request leaves the list.
+            Return Filtered(New DsProRskMo._FoAAABreachAprTrnDataTable, "BreachType", "DAL", "TradeDate", TradeDate.Date, "ApprovalFlag", "P")
         End Function
 
         Public Function GetBreachAprTrnByBreachID(ByVal qBreachID As String) As DsProRskMo._FoAAABreachAprTrnDataTable Implements ILimitEngineService.GetBreachAprTrnByBreachID

@@ -70,11 +70,34 @@ Namespace Services
             Return Rows(New DsProGenBo.BoAAAPHMExcelColDataTable)
         End Function
 
+        ''' <summary>
+        ''' Every transaction code (aaAAATransactionSdf) with its description and the custodian's
+        ''' settlement leg for it ("0" when the custodian has none), and any code the custodian has a
+        ''' leg for that the code table lacks.
+        ''' </summary>
         Public Function GetPHMSettLegByCPCode(ByVal qCPCode As String) As dsSDFSystem.pBoAAAPHMSettLegSelectByCPCodeDataTable Implements IMatchingEngineService.GetPHMSettLegByCPCode
-            Return FilteredFrom("BoAAAPHMSettleLegSdf", New dsSDFSystem.pBoAAAPHMSettLegSelectByCPCodeDataTable, "qCPCode", qCPCode)
+            Dim result As New dsSDFSystem.pBoAAAPHMSettLegSelectByCPCodeDataTable
+            result.Columns.Add("TrnDesc", GetType(String))
+            Dim legs As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            For Each leg As DataRow In Listing("BoAAAPHMSettleLegSdf", "qCPCode", qCPCode).Rows
+                If leg.Table.Columns.Contains("SettleLeg") Then legs(Text(leg("qTrnCode"))) = If(Text(leg("SettleLeg")), "0")
+            Next
+            For Each code As DataRow In Listing("aaAAATransactionSdf").Rows
+                If Not code.Table.Columns.Contains("qTrnCode") Then Exit For
+                Dim trnCode As String = Text(code("qTrnCode"))
+                result.Rows.Add(trnCode, If(legs.ContainsKey(trnCode), legs(trnCode), "0"), Text(code("TrnDesc")))
+                legs.Remove(trnCode)
+            Next
+            For Each leg As KeyValuePair(Of String, String) In legs
+                result.Rows.Add(leg.Key, leg.Value, Nothing)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
+        ''' <summary>The custodian's settlement legs become the rows sent.</summary>
         Public Sub UpdatePHMSettLeg(ByVal qCPCode As String, ByVal dt As dsSDFSystem.BoAAAPHMSettleLegSdfDataTable) Implements IMatchingEngineService.UpdatePHMSettLeg
+            Delete("BoAAAPHMSettleLegSdf", "qCPCode", qCPCode)
             Save(dt)
         End Sub
 

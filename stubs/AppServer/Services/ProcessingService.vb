@@ -172,8 +172,9 @@ Namespace Services
         End Function
 
         Public Function ImportMIDENOCustodianTxtByCycle(ByVal Cycle As Integer, ByRef SuccessMsg As String) As String Implements IProcessingService.ImportMIDENOCustodianTxtByCycle
+            ' The answer is the error text (empty when the import went through); the summary goes to SuccessMsg.
             SuccessMsg = RunHoldings("ImportMIDENOCustodianTxtByCycle", Today, Nothing, Nothing)
-            Return RunHoldings("ImportMIDENOCustodianTxtByCycle", Today, Nothing, Nothing)
+            Return ""
         End Function
 
         Public Sub IRSRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String) Implements IProcessingService.IRSRevaluation

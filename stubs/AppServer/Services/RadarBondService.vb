@@ -66,8 +66,16 @@ Namespace Services
             Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable)
         End Function
 
+        ''' <summary>The orders whose Uploaded flag is one of the flags ("AA|AB|F"), whose transaction code,
+        ''' stock and fund match the LIKE patterns given ("%P", "%MGS%", "%%").</summary>
         Public Function GetFoBndTranbyUploadedFlag(ByVal arg0 As String, ByVal mTranType As String, ByVal arg2 As String, ByVal arg3 As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlag
-            Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable)
+            Dim flags As String() = If(arg0, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
+            Dim result As dsProBndFo.FoBndPositionTrnDataTable = Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qTrnCode", mTranType, "qStockCode", arg2, "qFundCode", arg3)
+            For Each row As DataRow In result.Select()
+                If Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) Then result.Rows.Remove(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlagwithHolding
@@ -141,7 +149,16 @@ Namespace Services
         Public Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal arg1 As String) Implements IRadarBondService.UpdateBondTranOmgeoFlag
         End Sub
 
+        ''' <summary>Sets the Uploaded flag of the stored orders the criteria selects ("qBndTrnID in ('A','B')").</summary>
         Public Sub UpdateFoBndTranUploadedFlag(ByVal SelectCriteria As String, ByVal arg1 As String) Implements IRadarBondService.UpdateFoBndTranUploadedFlag
+            Dim store As DataTable = Table("FoBndPositionTrn")
+            SyncLock store
+                If Not store.Columns.Contains("Uploaded") Then store.Columns.Add("Uploaded", GetType(String))
+                For Each row As DataRow In store.Select(SelectCriteria)
+                    row("Uploaded") = arg1
+                Next
+                store.AcceptChanges()
+            End SyncLock
         End Sub
 
         Public Sub UpdateFoBndTrnbyDT(ByVal BuySell As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcPrice2 As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal FundStaffID As String) Implements IRadarBondService.UpdateFoBndTrnbyDT

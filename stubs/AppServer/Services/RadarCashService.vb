@@ -17,6 +17,7 @@ Namespace Services
         End Sub
 
         Public Sub DeleteBufferSetting(ByVal FundCode As String) Implements IRadarCashService.DeleteBufferSetting
+            Delete("FoCshBufferSettingSdf", "qFundCode", FundCode)
         End Sub
 
         Public Sub DeleteFoCshProposeDeal(ByVal FoCshProposeTrn As DsProCshFo.FoCshProposeTrnDataTable) Implements IRadarCashService.DeleteFoCshProposeDeal
@@ -56,7 +57,7 @@ Namespace Services
         End Function
 
         Public Function GetCashPoolFundComponent(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal SectionPF As Integer, ByVal arg6 As Integer, ByVal PCR As String, ByVal QFND As String) As DsProCshFo.sp_GenCashPoolFundComponentDataTable Implements IRadarCashService.GetCashPoolFundComponent
-            Return Filtered(New DsProCshFo.sp_GenCashPoolFundComponentDataTable)
+            Return Filtered(New DsProCshFo.sp_GenCashPoolFundComponentDataTable, "qCurrency", If(String.IsNullOrEmpty(PCR), Nothing, PCR))
         End Function
 
         Public Function GetCashProjection(ByVal Adtdate As Date, ByVal FundCode As String, ByVal CycleID As Integer) As DsProCshFo.sp_GenCashProjectionDataTable Implements IRadarCashService.GetCashProjection
@@ -160,7 +161,9 @@ Namespace Services
             Save(DtResult)
         End Sub
 
+        ''' <summary>Keeps the fund's buffer: its percentage and absolute amount (a fund with none gets a new row).</summary>
         Public Sub UpdateBufferSetting(ByVal ExtCode As String, ByVal StockCode As String, ByVal Source As String) Implements IRadarCashService.UpdateBufferSetting
+            Upsert("FoCshBufferSettingSdf", 1, "qFundCode", ExtCode, "BufferPercentage", StockCode, "BufferAbsolute", Source, "KeyInDate", Now)
         End Sub
 
         Public Sub UpdateFoCshPositionTrn(ByVal CashData As DsProCshFo.FoCshPositionTrnDataTable) Implements IRadarCashService.UpdateFoCshPositionTrn

@@ -11,6 +11,7 @@ Namespace Services
         End Sub
 
         Public Sub DeleteYCurve(ByVal DateValue As Date, ByVal qBenchmarkCode As String, ByVal TenorYr As String) Implements IRadarDerivativeService.DeleteYCurve
+            Delete("aaAAAYieldCurveHst", "ValueDate", DateValue.Date, "qBenchmarkCode", qBenchmarkCode, "TenorYr", CDbl(TenorYr))
         End Sub
 
         Public Function ExecuteDevEvent(ByVal DTDESetup As DsProDevBo.spGenDerEventDataTable, ByVal KO As Boolean, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByRef ErrorValue As String, ByVal HandlingFee As String, ByVal rgHFSplitMethod As String, ByVal Coupon As Boolean, ByVal Fixing As Boolean) As Boolean Implements IRadarDerivativeService.ExecuteDevEvent
@@ -121,7 +122,7 @@ Namespace Services
         End Function
 
         Public Function GetSelectedYCurve(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String) As dsProRskPa.aaAAAYieldCurveHstDataTable Implements IRadarDerivativeService.GetSelectedYCurve
-            Return Filtered(New dsProRskPa.aaAAAYieldCurveHstDataTable, "qBenchmarkCode", BenchmarkCode)
+            Return FilteredBetween(New dsProRskPa.aaAAAYieldCurveHstDataTable, "ValueDate", StartDate, EndDate, "qBenchmarkCode", BenchmarkCode)
         End Function
 
         Public Function GetSimDailyStockRtn(ByVal GetDTStockCodeList As String) As dsProRskPa.pGetSimDailyStockRtnDataTable Implements IRadarDerivativeService.GetSimDailyStockRtn

@@ -51,7 +51,16 @@ Namespace Services
         End Function
 
         Public Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date) As DataTable Implements IRadarLoanService.GetLoanProjSchedule
-            Return Filtered(Table("GetLoanProjSchedule").Clone())
+            ' The account's stored payment schedule, its figures as numbers (the screen adds them up per year).
+            Dim schedule As New DataTable("GetLoanProjSchedule")
+            schedule.Columns.Add("qLoanAccCode", GetType(String))
+            schedule.Columns.Add("RowNo", GetType(Integer))
+            schedule.Columns.Add("NPD", GetType(Date))
+            schedule.Columns.Add("NPDYear", GetType(String))
+            For Each amount As String In {"OpenBal", "AccruedInt", "PrincipalPaid", "IntPaid", "ExpensePaid", "PenaltyIntPaid", "IntCapitalise", "EndBal", "YrEndBal"}
+                schedule.Columns.Add(amount, GetType(Decimal))
+            Next
+            Return Filtered(schedule, "qLoanAccCode", LoanAccCode)
         End Function
 
         Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn

@@ -27,7 +27,7 @@ Namespace Services
         End Function
 
         Public Function GetBoProExpPaymentTrnByTrxID(ByVal TrxID As String) As dsProProFo.BoProExpPaymentTrnDataTable Implements IRadarPropertyService.GetBoProExpPaymentTrnByTrxID
-            Return Filtered(New dsProProFo.BoProExpPaymentTrnDataTable)
+            Return Filtered(New dsProProFo.BoProExpPaymentTrnDataTable, "qProPaymentTrxID", TrxID)
         End Function
 
         Public Function GetBoProValuationHstByCode(ByVal StockCode As String) As dsProProFo.BoProValuationHstDataTable Implements IRadarPropertyService.GetBoProValuationHstByCode

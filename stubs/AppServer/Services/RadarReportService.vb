@@ -74,16 +74,21 @@ Namespace Services
         End Function
 
         Public Function GetCollateEmailByMailGroup(ByVal ov_sMailGrp As String) As dsSDFGeneral._RptMailListDataTable Implements IRadarReportService.GetCollateEmailByMailGroup
-            Return Rows(New dsSDFGeneral._RptMailListDataTable)
+            Return Rows(New dsSDFGeneral._RptMailListDataTable, "MailGroup", ov_sMailGrp)
         End Function
 
+        ' sMail is the name the group was loaded under; the group is stored again under its new name.
         Public Sub UpdateCollateEmail(ByVal txtMailGroup As String, ByVal txtDescription As String, ByVal sEmail As String, ByVal sMail As String, ByVal CmbType As String) Implements IRadarReportService.UpdateCollateEmail
+            Delete("_RptMailList", "MailGroup", sMail)
+            Insert("_RptMailList", "MailGroup", txtMailGroup, "vaDesc", txtDescription, "Email", sEmail, "sType", CmbType)
         End Sub
 
         Public Sub InsertCollateEmail(ByVal txtMailGroup As String, ByVal txtDescription As String, ByVal sEmail As String, ByVal CmbType As String) Implements IRadarReportService.InsertCollateEmail
+            Insert("_RptMailList", "MailGroup", txtMailGroup, "vaDesc", txtDescription, "Email", sEmail, "sType", CmbType)
         End Sub
 
         Public Sub DeleteCollateEmail(ByVal txtMailGroup As String) Implements IRadarReportService.DeleteCollateEmail
+            Delete("_RptMailList", "MailGroup", txtMailGroup)
         End Sub
 
         Public Sub ReportTrack(ByVal edit As String, ByVal dt As DataTable) Implements IRadarReportService.ReportTrack

@@ -208,7 +208,8 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionTrnByAll_F(ByVal Stock As String, ByVal OmnibusGroup As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByAll_F
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(Stock))
+            ' The trades not yet uploaded (Uploaded F); "%%" stands for every stock.
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "Uploaded", "F", "qStockCode", KeyOrAll(If(Stock, "").Trim("%"c)), "OmnibusGrp", KeyOrAll(OmnibusGroup))
         End Function
 
         Public Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As Integer, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByFundStockCP

@@ -213,7 +213,7 @@ Namespace Services
         End Function
 
         Public Function GetUTFEditingByqTrnCode(ByVal Mode As String) As DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable Implements IRadarUTFService.GetUTFEditingByqTrnCode
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable)
+            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable, "qTrnCode", Mode)
         End Function
 
         Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarUTFService.GetUTFEntryView

@@ -331,7 +331,7 @@ Namespace Services
         End Function
 
         Public Function GetUTFTrailerCommByDateAgentCommNUTFComm(ByVal EffectiveDate As Date, ByVal AgentCommCat As String, ByVal UTFCommCat As String) As DsProAgyBo._AgentUTFTrailerCommSdfDataTable Implements ISDFCPService.GetUTFTrailerCommByDateAgentCommNUTFComm
-            Return Filtered(New DsProAgyBo._AgentUTFTrailerCommSdfDataTable, "qAgentComCategory", AgentCommCat)
+            Return Filtered(New DsProAgyBo._AgentUTFTrailerCommSdfDataTable, "qAgentComCategory", AgentCommCat, "qUTFComCategory", UTFCommCat, "EffectiveDate", EffectiveDate)
         End Function
 
         Public Sub ImportAgentMiscCommTrn(ByVal BtnBrowse As String, ByVal SourceCombox As String) Implements ISDFCPService.ImportAgentMiscCommTrn

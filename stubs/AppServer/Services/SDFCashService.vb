@@ -15,7 +15,7 @@ Namespace Services
         End Function
 
         Public Function GetCashValidCounterGroupByID(ByVal CPGroupID As String) As dsSDFCash.FoCshValidCPGroupPdfDataTable Implements ISDFCashService.GetCashValidCounterGroupByID
-            Return Filtered(New dsSDFCash.FoCshValidCPGroupPdfDataTable, "qCPGroupID", CPGroupID)
+            Return Filtered(New dsSDFCash.FoCshValidCPGroupPdfDataTable, "qCshCPGroup", CPGroupID)
         End Function
 
         Public Function GetCshCounterParty(ByVal qCPCode As String) As dsSDFCash.aaCshCounterPartyPdfDataTable Implements ISDFCashService.GetCshCounterParty
@@ -35,7 +35,7 @@ Namespace Services
         End Function
 
         Public Function GetFoCshCPGroupPdfByCPGroup(ByVal CPGroupID As String) As dsSDFCash.FoCshCPGroupPdfDataTable Implements ISDFCashService.GetFoCshCPGroupPdfByCPGroup
-            Return Filtered(New dsSDFCash.FoCshCPGroupPdfDataTable, "qCPGroupID", CPGroupID)
+            Return Filtered(New dsSDFCash.FoCshCPGroupPdfDataTable, "qCshCPGroup", CPGroupID)
         End Function
 
         Public Sub UpdateCashValidCounterGroup(ByVal MyFoCshValidCPGroup As dsSDFCash.FoCshValidCPGroupPdfDataTable) Implements ISDFCashService.UpdateCashValidCounterGroup

@@ -51,7 +51,7 @@ Namespace Services
         End Function
 
         Public Function GetHoliday(ByVal CountryID As String, ByVal State As String, ByVal NumYear As Decimal) As dsSDFCommon.aaAAAHolidaySdfDataTable Implements ISDFCommonService.GetHoliday
-            Return Filtered(New dsSDFCommon.aaAAAHolidaySdfDataTable, "qCountryID", CountryID, "qStateID", State)
+            Return FilteredBetween(New dsSDFCommon.aaAAAHolidaySdfDataTable, "HolidayDate", New Date(CInt(NumYear), 1, 1), New Date(CInt(NumYear), 12, 31), "qCountryID", CountryID, "qStateID", State)
         End Function
 
         Public Function GetHolidayByCountryHol(ByVal CountryCode As String, ByVal DateValue As Date) As dsSDFCommon.aaAAAHolidaySdfDataTable Implements ISDFCommonService.GetHolidayByCountryHol

@@ -65,7 +65,18 @@ Namespace Services
         End Sub
 
         Public Function GetCycleScriptListByCycleRootScriptID(ByVal Cycle As Integer, ByVal SODEOD As String) As dsSDFSODEOD.sp_GetCycleScriptListByCycleRootScriptIDDataTable Implements ISDFSODEODService.GetCycleScriptListByCycleRootScriptID
-            Return FilteredFrom("BoAAASODEODSdf", New dsSDFSODEOD.sp_GetCycleScriptListByCycleRootScriptIDDataTable, "qCycle", Cycle)
+            ' The scripts under the root (SOD or EOD) that have a place in the cycle's sequence (Sequence1 for
+            ' the first cycle, Sequence2 for the second), in that order.
+            Dim sequence As String = If(Cycle = 0, "Sequence1", "Sequence2")
+            Dim result As New dsSDFSODEOD.sp_GetCycleScriptListByCycleRootScriptIDDataTable
+            Dim scripts As DataTable = Table("BoAAASODEODSdf")
+            If Not scripts.Columns.Contains(sequence) OrElse Not scripts.Columns.Contains("RootScriptID") Then Return result
+            Dim listed = scripts.Rows.Cast(Of DataRow)().Where(Function(r) Text(r("RootScriptID")) = SODEOD AndAlso IsNumeric(Text(r(sequence)))).OrderBy(Function(r) CInt(Text(r(sequence)))).ToArray()
+            For Each row As DataRow In listed
+                result.Rows.Add(CInt(Text(row(sequence))), Text(row("ScriptDesc")), Text(row("qScriptID")))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetIncompleteValList(ByVal FundCode As String, ByVal ValDate As Date, ByVal Cycle As Integer) As DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable Implements ISDFSODEODService.GetIncompleteValList

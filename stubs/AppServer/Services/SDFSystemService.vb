@@ -31,7 +31,7 @@ Namespace Services
         End Function
 
         Public Function GetaaAAANotification_FunctionRolePdfByFunctionRole(ByVal FunctionValue As String, ByVal Role As String) As dsSDFSystem.aaAAANotification_FunctionRolePdfDataTable Implements ISDFSystemService.GetaaAAANotification_FunctionRolePdfByFunctionRole
-            Return Filtered(New dsSDFSystem.aaAAANotification_FunctionRolePdfDataTable)
+            Return Filtered(New dsSDFSystem.aaAAANotification_FunctionRolePdfDataTable, "qFunction", FunctionValue, "qRoleID", Role)
         End Function
 
         Public Function GetBoAAADiminutionPctTrnByDate(ByVal DtDate As Date) As dsSDFSystem.BoAAADiminutionPctTrnDataTable Implements ISDFSystemService.GetBoAAADiminutionPctTrnByDate

@@ -54,14 +54,29 @@ Namespace Services
         End Sub
 
         Public Function User_Role_ReportPermission_GetData(ByVal qRoleID As String) As dsClSecurity._User_Role_ReportPermission_GetDataDataTable Implements ISecurityService.User_Role_ReportPermission_GetData
-            Return Rows(New dsClSecurity._User_Role_ReportPermission_GetDataDataTable, "qRoleID", qRoleID)
+            ' Every report node of the permission tree (_RptPermissionNode), each allowed where the
+            ' role's _User_Role_ReportPermission row for it says so.
+            Dim result As New dsClSecurity._User_Role_ReportPermission_GetDataDataTable
+            For Each node As dsClSecurity._User_Role_ReportPermission_GetDataRow In RowsWhere(New dsClSecurity._User_Role_ReportPermission_GetDataDataTable With {.TableName = "_RptPermissionNode"}, Function(r) True)
+                Dim row As dsClSecurity._User_Role_ReportPermission_GetDataRow = result.New_User_Role_ReportPermission_GetDataRow()
+                row.ItemArray = node.ItemArray
+                row.qRoleID = qRoleID
+                row.IsAllowed = Table("_User_Role_ReportPermission").Rows.Cast(Of DataRow).Any(Function(r) Matches(r, {"qRoleID", qRoleID, "qRepID", node.qRepID, "IsAllowed", True}))
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub User_Role_ReportPermission_RefreshData() Implements ISecurityService.User_Role_ReportPermission_RefreshData
         End Sub
 
-        Public Sub User_Role_ReportPermission_Update(ByVal dt As dsClSecurity._User_Role_ReportPermission_GetDataDataTable) Implements ISecurityService.User_Role_ReportPermission_Update
-            Save(dt)
+        Public Sub User_Role_ReportPermission_Update(ByVal dt As DataTable) Implements ISecurityService.User_Role_ReportPermission_Update
+            ' Each row sent (role, report, allowed) replaces the role's row for that report.
+            For Each row As DataRow In dt.Rows
+                Delete("_User_Role_ReportPermission", "qRoleID", row("qRoleID"), "qRepID", row("qRepID"))
+                Insert("_User_Role_ReportPermission", "qRoleID", row("qRoleID"), "ReportType", row("ReportType"), "qRepID", row("qRepID"), "IsAllowed", row("IsAllowed"))
+            Next
         End Sub
 
     End Class

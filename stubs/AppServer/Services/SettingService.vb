@@ -177,6 +177,11 @@ Namespace Services
 
         Public Sub UpdateAgencyEOMGloablData(ByVal closeDate As Date, ByVal closeSequence As Integer, ByVal dataType As String, ByVal withholdingTaxRate As Decimal, ByVal salesChargeMethod As Integer) Implements ISettingService.UpdateAgencyEOMGloablData
             Insert("_AgencyEOMGlobal", "CloseDate", closeDate, "CloseSequence", closeSequence, "DataType", dataType, "WTHTaxRate", withholdingTaxRate, "SalesChrgCalcMethod", salesChargeMethod)
+            ' The agency settings the global setting screen reads back from _Setting.
+            For Each pair As Object() In {New Object() {"AgencyCurrCloseSeq", closeSequence}, New Object() {"AgencyWithholdingTax", withholdingTaxRate}, New Object() {"AgencyCapTrnSalesChrgCalcMethod", salesChargeMethod}}
+                Delete("_Setting", "S_Name", pair(0))
+                Insert("_Setting", "S_Name", pair(0), "S_Value", Text(pair(1)), "S_Type", "AGENCY")
+            Next
         End Sub
 
         Public Sub AddSODEODExcp(ByVal qSODEODCode As String, ByVal excpType As String, ByVal excpMsg As String) Implements ISettingService.AddSODEODExcp

@@ -86,16 +86,30 @@ Namespace DevExpress.XtraPivotGrid
                     result.Columns.Add(caption, GetType(Decimal)).ExtendedProperties("Field") = dataFields(d)
                 Next
             Next
+            ' A column field with a running total: a cell sums its row's values over the columns up to it.
+            Dim running As Boolean = colFields.Any(Function(f) f.RunningTotal)
             Dim addRow = Sub(rk As String, rv As Object())
                              Dim dr As DataRow = result.NewRow()
                              For i As Integer = 0 To rowFields.Count - 1
                                  dr(i) = If(rv Is Nothing, If(i = 0, "Grand Total", ""), FormatValue(rv(i), rowFields(i)))
                              Next
                              Dim c As Integer = rowFields.Count
+                             Dim sums(dataFields.Count - 1) As Decimal
+                             Dim seen(dataFields.Count - 1) As Boolean
                              For Each ck As String In colKeys
                                  For d As Integer = 0 To dataFields.Count - 1
                                      Dim vals As List(Of Decimal) = Nothing
-                                     If cells.TryGetValue(rk & ChrW(2) & ck & ChrW(2) & d.ToString(), vals) Then dr(c) = Summarize(vals, dataFields(d).SummaryType)
+                                     If cells.TryGetValue(rk & ChrW(2) & ck & ChrW(2) & d.ToString(), vals) Then
+                                         Dim cell As Decimal = Summarize(vals, dataFields(d).SummaryType)
+                                         If running AndAlso ck <> ChrW(3) Then
+                                             sums(d) += cell
+                                             seen(d) = True
+                                             cell = sums(d)
+                                         End If
+                                         dr(c) = cell
+                                     ElseIf running AndAlso ck <> ChrW(3) AndAlso seen(d) Then
+                                         dr(c) = sums(d)
+                                     End If
                                      c += 1
                                  Next
                              Next

@@ -123,7 +123,9 @@ Namespace DevExpress.XtraPivotGrid
         Private Sub Grid_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
             For Each c As DataColumn In m_Result.Columns
                 Dim f As PivotGridField = TryCast(c.ExtendedProperties("Field"), PivotGridField)
-                If f IsNot Nothing AndAlso m_Grid.Columns.Contains(c.ColumnName) Then m_Grid.Columns(c.ColumnName).DefaultCellStyle.Format = f.CellFormat.FormatString
+                ' A composite format ("{0:n}") gives the grid the format inside it ("n").
+                Dim composite As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(f IsNot Nothing, f.CellFormat.FormatString, ""), "^\{0:([^}]*)\}$")
+                If f IsNot Nothing AndAlso m_Grid.Columns.Contains(c.ColumnName) Then m_Grid.Columns(c.ColumnName).DefaultCellStyle.Format = If(composite.Success, composite.Groups(1).Value, f.CellFormat.FormatString)
             Next
         End Sub
 

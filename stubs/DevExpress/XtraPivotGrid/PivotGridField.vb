@@ -21,7 +21,18 @@ Namespace DevExpress.XtraPivotGrid
         Public Property UnboundExpression As String
         Public Property UnboundFieldName As String
         Public Property UnboundType As DevExpress.Data.UnboundColumnType
+        Private m_RunningTotal As Boolean
+
+        ''' <summary>A column field's running total: each cell adds up the cells of its row up to its column.</summary>
         Public Property RunningTotal As Boolean
+            Get
+                Return m_RunningTotal
+            End Get
+            Set(value As Boolean)
+                m_RunningTotal = value
+                Changed()
+            End Set
+        End Property
         Public Property SortOrder As DevExpress.XtraPivotGrid.PivotSortOrder
         Public Property Index As Integer
         Public ReadOnly Property CellFormat As New DevExpress.Utils.FormatInfo()

@@ -73,8 +73,12 @@ Namespace DevExpress.XtraWizard
                 If value Is Nothing OrElse value Is SelectedPage Then Return
                 Dim prev As BaseWizardPage = SelectedPage
                 Dim dir As Direction = If(Pages.IndexOf(value) < Pages.IndexOf(prev), Direction.Backward, Direction.Forward)
-                ShowPage(value)
-                RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(value, dir))
+                ' A page chosen in code passes SelectedPageChanging too, which may turn it away or redirect it.
+                Dim e As New WizardPageChangingEventArgs(value, dir)
+                RaiseEvent SelectedPageChanging(Me, e)
+                If e.Cancel OrElse e.Page Is Nothing OrElse e.Page Is prev Then Return
+                ShowPage(e.Page)
+                RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(e.Page, dir))
             End Set
         End Property
 
@@ -161,7 +165,8 @@ Namespace DevExpress.XtraWizard
             End If
             Dim e As New WizardCommandButtonClickEventArgs(SelectedPage)
             RaiseEvent NextClick(Me, e)
-            If e.Handled Then Return
+            ' The wizard's own step goes on from the page shown now (a NextClick handler may have moved it).
+            If e.Handled OrElse SelectedPageIndex + 1 >= Pages.Count Then Return
             MoveTo(Pages(SelectedPageIndex + 1), Direction.Forward)
         End Sub
 

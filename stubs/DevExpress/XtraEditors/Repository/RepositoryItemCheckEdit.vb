@@ -65,5 +65,16 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent CheckedChanged(sender, e)
             RaiseEvent CheckStateChanged(sender, e)
         End Sub
+        ''' <summary>The text a check cell shows: the display value of its state, else Checked, Unchecked or Indeterminate.</summary>
+        Public Overrides Function GetDisplayText(format As DevExpress.Utils.FormatInfo, editValue As Object) As String
+            If editValue Is Nothing OrElse IsDBNull(editValue) Then Return ""
+            If SameValue(editValue, ValueChecked) Then Return If(DisplayValueChecked <> "", DisplayValueChecked, "Checked")
+            If SameValue(editValue, ValueUnchecked) Then Return If(DisplayValueUnchecked <> "", DisplayValueUnchecked, "Unchecked")
+            Return If(DisplayValueGrayed <> "", DisplayValueGrayed, "Indeterminate")
+        End Function
+
+        Private Shared Function SameValue(value As Object, stateValue As Object) As Boolean
+            Return Object.Equals(value, stateValue) OrElse (stateValue IsNot Nothing AndAlso String.Equals(value.ToString(), stateValue.ToString(), StringComparison.OrdinalIgnoreCase))
+        End Function
     End Class
 End Namespace

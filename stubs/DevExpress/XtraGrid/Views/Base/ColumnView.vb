@@ -1032,7 +1032,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If g.IsCurrentCellInEditMode Then g.CancelEdit()
                 g.Columns.Clear()
                 If IsCheckBoxSelect() Then
-                    Dim sc As New DataGridViewCheckBoxColumn() With {.HeaderText = "", .Width = 24, .Name = "__select", .SortMode = DataGridViewColumnSortMode.NotSortable}
+                    Dim sc As New DataGridViewCheckBoxColumn() With {.HeaderText = "", .Width = 24, .FillWeight = 2.4F, .Name = "__select", .SortMode = DataGridViewColumnSortMode.NotSortable}
                     g.Columns.Add(sc)
                 End If
                 For Each c In GetDisplayColumns()

@@ -1,0 +1,281 @@
+Imports ClosedXML.Excel
+Imports DevExpress.XtraGrid
+Imports ObreRo
+
+' Screens that read a spreadsheet the user picks, export what they show to a file, compute a pivot or
+' chart from their data, or export a report: each created as its ribbon handler creates it, the file
+' picked through the screen's own file dialog, and what came back checked in the file or the server's store.
+Public Class ExportAndUploadScreensTests
+
+    ' PORTFOLIO > Transaction > Others > Special Index Rate, Upload: the rates of a sheet the user picks
+    ' (value date, benchmark, rate from row 2 on) reach the server as index rates, once every row names a
+    ' known benchmark; a sheet with an unknown benchmark is turned away with its row and nothing is sent.
+    <Fact>
+    Public Sub SpecialIndexRateUploadSendsTheRatesOfThePickedSheet()
+        SignIn()
+        Dim valueDate As Date = New Date(2031, 1, 1).AddDays(New Random().Next(0, 3000))
+        Dim goodFile As String = Sheet({"Value Date", "Index Benchmark", "Rate"}, {valueDate, "COF1M", 3.25}, {valueDate, "COF3M", 3.5})
+        Dim badFile As String = Sheet({"Value Date", "Index Benchmark", "Rate"}, {valueDate.AddDays(1), "COF1M", 2.5}, {valueDate.AddDays(1), "NOSUCH", 2.75})
+        Dim UCRSPSetting As New UCSpIndexIntRate
+        Tab(UCRSPSetting, "Special Index Rate",
+            Sub()
+                ChooseFile(badFile)
+                Press(UCRSPSetting, "BtnUpload")
+                Assert.Contains("Invalid Index Benchmark at Row 3 - " & valueDate.AddDays(1).ToString(), Messages)
+                ChooseFile(goodFile)
+                Press(UCRSPSetting, "BtnUpload")
+                Assert.Contains("2 rate(s) uploaded.", Messages)
+            End Sub)
+        Dim stored = FendarenServiceRef.FendarenServices.CALSAVORateRefService.GetSpIndexRate("%%", valueDate, valueDate.AddDays(1))
+        Assert.Equal({"COF1M 3.25", "COF3M 3.5"}, stored.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qIndexBenchmark")) & " " & CDbl(r("Rate"))).OrderBy(Function(s) s).ToArray())
+        IO.File.Delete(goodFile)
+        IO.File.Delete(badFile)
+    End Sub
+
+    ' EQUITY > Print > Send Dealing Instruction: Send exports the dealing instruction report of the broker,
+    ' manager and trade date chosen to a PDF and puts it on an unsent mail (the report file itself is
+    ' not in the tree: the report stand-in exports what it is given). A missing broker ends the send in
+    ' the screen's own error handling, with no mail.
+    <Fact>
+    Public Sub DealingInstructionSendMailsThePdfOfTheChosenBrokerAndManager()
+        SignIn()
+        Dim outbox As String = Microsoft.Office.Interop.Outlook.MailItem.OutboxFolder
+        IO.Directory.CreateDirectory(outbox)
+        Dim before As New HashSet(Of String)(IO.Directory.GetFiles(outbox))
+        Dim frmRadarStockDealingInstruction As New FormRadarStockDealingInstruction
+        Dim stillOpen As Boolean
+        OpenDialog(frmRadarStockDealingInstruction,
+                   Sub()
+                       Find(Of FendarenControls.FendarenLookUpEdit)(frmRadarStockDealingInstruction, "CmbManagerCode").SetMyValue("MGR01")
+                       Press(frmRadarStockDealingInstruction, "BtnSend")
+                       stillOpen = frmRadarStockDealingInstruction.Visible
+                       Find(Of FendarenControls.FendarenLookUpEdit)(frmRadarStockDealingInstruction, "CmbCounterParty").SetMyValue("BRK01")
+                       Find(Of DevExpress.XtraEditors.DateEdit)(frmRadarStockDealingInstruction, "DtpTradeDate").EditValue = New Date(2026, 3, 2)
+                       Press(frmRadarStockDealingInstruction, "BtnSend")
+                   End Sub)
+        Assert.True(stillOpen)
+        Dim mails As String() = IO.Directory.GetFiles(outbox).Where(Function(f) Not before.Contains(f)).ToArray()
+        Assert.Single(mails)
+        Dim mail As String = IO.File.ReadAllText(mails(0))
+        Dim sReport As String = PdfText(Attachment(mail, "DealingInstruction.pdf"))
+        Assert.Contains("(Report: ReportCrDealingInstruction)", sReport)
+        Assert.Contains("= BRK01)", sReport)
+        Assert.Contains("= MGR01)", sReport)
+        Assert.Contains("= admin)", sReport)
+    End Sub
+
+    ' CASH > Working > Cash Projection Summary, Load: the pivot adds up each fund's cash flows per category
+    ' and settlement date, as running totals along the dates while Cumulative is ticked, day by day once
+    ' it is not.
+    <Fact>
+    Public Sub CashProjectionSummaryAddsUpTheFlowsPerDateCumulativeOrNot()
+        SignIn()
+        Dim UC As New UCRCCashProjectionSummary
+        Dim cumulative As String() = Nothing
+        Dim redemption As String() = Nothing
+        Dim daily As String() = Nothing
+        Tab(UC, "Cash Flow Projection",
+            Sub()
+                Press(UC, "btnLoad")
+                cumulative = PivotCells(UC, "FUNDCP", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
+                redemption = PivotCells(UC, "FUNDCP", "Redemption", "2026-03-02", "2026-03-03", "2026-03-04")
+                Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
+                daily = PivotCells(UC, "FUNDCP", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
+            End Sub)
+        Assert.Equal({"100", "75", "100"}, cumulative)
+        Assert.Equal({"", "-10", "-10"}, redemption)
+        Assert.Equal({"100", "-25", "25"}, daily)
+    End Sub
+
+    ' CASH > Working > Cash Projection Summary, To Excel: the pivot the screen shows is written to the
+    ' .xlsx the user names, its figures as numbers.
+    <Fact>
+    Public Sub CashProjectionSummaryExportsThePivotToTheNamedWorkbook()
+        SignIn()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "h7-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim UC As New UCRCCashProjectionSummary
+        Tab(UC, "Cash Flow Projection",
+            Sub()
+                Press(UC, "btnLoad")
+                ChooseFile(path)
+                Press(UC, "btnToExcel")
+                Assert.Contains("Data has been successfully exported to Excel.", Messages)
+            End Sub)
+        Using book As New XLWorkbook(path)
+            Dim sheet = book.Worksheet(1)
+            Dim header = sheet.Row(1).CellsUsed().Select(Function(c) c.GetString()).ToList()
+            Assert.Equal({"Fund Name", "Fund Code", "Stock Currency", "Category"}, header.Take(4).ToArray())
+            Dim placement = sheet.RowsUsed().Single(Function(r) r.Cell(2).GetString() = "FUNDCP" AndAlso r.Cell(4).GetString() = "Placement")
+            Dim lastDate As Integer = header.IndexOf(header.Last(Function(h) h.StartsWith("2026-03-04"))) + 1
+            Assert.Equal(100.0, placement.Cell(lastDate - 2).GetDouble())
+            Assert.Equal(75.0, placement.Cell(lastDate - 1).GetDouble())
+            Assert.Equal(100.0, placement.Cell(lastDate).GetDouble())
+        End Using
+        IO.File.Delete(path)
+    End Sub
+
+    ' EQUITY > Order Data, To Bloomberg (the company exports orders to Bloomberg): the orders of the stock
+    ' typed go through Excel to the .xlsx the user names, a header row of their columns and a row an
+    ' order; with no stock typed there is nothing to export.
+    <Fact>
+    Public Sub OrderDataExportsTheStocksOrdersForBloombergThroughExcel()
+        SignIn()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "h7-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "BloombergExport", "S_Value", "True")
+        Try
+            Dim UcRSOrderData As New UcRSOrderData
+            Tab(UcRSOrderData, "Order Data",
+                Sub()
+                    Press(UcRSOrderData, "BtnToBloomberg")
+                    Assert.Equal({"No Record To Export"}, Messages.ToArray())
+                    Find(Of Control)(UcRSOrderData, "CmbStock").Text = "BBGX01"
+                    ChooseFile(path)
+                    Press(UcRSOrderData, "BtnToBloomberg")
+                End Sub)
+        Finally
+            AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "BloombergExport", "S_Value", "False")
+        End Try
+        Using book As New XLWorkbook(path)
+            Dim rows = book.Worksheet(1).RowsUsed().Select(Function(r) String.Join(" ", r.Cells(1, 4).Select(Function(c) c.GetString()))).ToArray()
+            Assert.Equal({"qFundCode qStockCode OrderQty OrderPrice", "FUND01 BBGX01 12000 4.15", "FUND02 BBGX01 8000 4.2"}, rows)
+        End Using
+        IO.File.Delete(path)
+    End Sub
+
+    ' PORTFOLIO > Setting > Holiday, Upload Holidays: each row of the sheet the user picks (date, description,
+    ' state, country) adds a holiday, or renames the one already on that day; a row whose date is not a
+    ' date is skipped.
+    <Fact>
+    Public Sub HolidayUploadAddsTheSheetsHolidaysAndRenamesOnesAlreadyThere()
+        SignIn()
+        Dim day As Date = New Date(2041, 1, 1).AddDays(New Random().Next(0, 3000))
+        Dim firstFile As String = Sheet({"Date", "Description", "State", "Country"}, {day, "Founders Day", "SGR", "MY"}, {day.AddDays(1), "Founders Day 2", "SGR", "MY"}, {"not a date", "Nothing", "SGR", "MY"})
+        Dim secondFile As String = Sheet({"Date", "Description", "State", "Country"}, {day, "Founding Day", "SGR", "MY"})
+        Dim oUC As New UCHoliday
+        Tab(oUC, "Holiday",
+            Sub()
+                ChooseFile(firstFile)
+                Press(oUC, "btnUpdHoli")
+                Assert.Contains("Upload complete. Success: 2, Updated: 0 ", Messages)
+                ChooseFile(secondFile)
+                Press(oUC, "btnUpdHoli")
+                Assert.Contains("Upload complete. Success: 0, Updated: 1 ", Messages)
+            End Sub)
+        Dim stored = AppServer.Store.Table("aaAAAHolidaySdf").Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso Convert.ToString(r("qStateID")) = "SGR" AndAlso Not IsDBNull(r("HolidayDate")) AndAlso CDate(r("HolidayDate")) >= day AndAlso CDate(r("HolidayDate")) <= day.AddDays(1))
+        Assert.Equal({"Founders Day 2", "Founding Day"}, stored.Select(Function(r) CStr(r("HolidayDesc"))).OrderBy(Function(d) d).ToArray())
+        IO.File.Delete(firstFile)
+        IO.File.Delete(secondFile)
+    End Sub
+
+    ' PORTFOLIO > Setting > Enquiry: the screen opens in its tab, the result area filling it, with no error
+    ' (its loading label and filter pop-up window are made with it; their resizing and set-up read them).
+    <Fact>
+    Public Sub EnquiryScreenOpensWithItsResultAreaReady()
+        SignIn()
+        Dim oUC As New UcRPEnquiry
+        Dim resultDock As DockStyle
+        Tab(oUC, "Enquiry Screen", Sub() resultDock = Find(Of GridControl)(oUC, "gridResult").Dock)
+        Assert.Equal(DockStyle.Fill, resultDock)
+        Assert.Empty(Messages)
+    End Sub
+
+    ' LOAN > Analysis > Projected Schedule, Project: the chart shows a bar a year for the account's
+    ' year-end balance, principal paid and interest paid, each the sum of that year's payments; with no
+    ' account chosen the user is asked for one.
+    <Fact>
+    Public Sub ProjectedScheduleChartsEachYearsSumsOfTheAccountsPayments()
+        SignIn()
+        Dim uc As New UcRLProjectedSchedule
+        Dim bars As String() = Nothing
+        Tab(uc, "Projected Schedule",
+            Sub()
+                Press(uc, "btnProject")
+                Assert.Contains("Please Select Loan Account Code!", Messages)
+                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode").SetMyValue("LNPROJ01")
+                Press(uc, "btnProject")
+                Dim chart = Find(Of DevExpress.XtraCharts.ChartControl)(uc, "chartProjSchedule")
+                bars = Enumerable.Range(0, 3).SelectMany(Function(i) chart.Series(i).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Select(Function(p) i & ":" & p.Argument & "=" & p.Values(0))).ToArray()
+            End Sub)
+        Assert.Equal({"0:2027=700", "0:2028=0", "1:2027=300", "1:2028=700", "2:2027=27", "2:2028=10.5"}, bars)
+    End Sub
+
+    ' ---- helpers ----
+
+    ''' <summary>The cells of the pivot's row of that fund and category under the settlement dates given, as the screen shows them.</summary>
+    Private Shared Function PivotCells(ByVal root As Control, ByVal fundCode As String, ByVal category As String, ByVal ParamArray dates() As String) As String()
+        Dim shown As DataTable = CType(Find(Of DevExpress.XtraPivotGrid.PivotGridControl)(root, "PivotGridControl1").Controls.OfType(Of DataGridView)().First().DataSource, DataTable)
+        Dim row As DataRow = shown.Rows.Cast(Of DataRow).Single(Function(r) Convert.ToString(r("Fund Code")) = fundCode AndAlso Convert.ToString(r("Category")) = category)
+        Return dates.Select(Function(d) Convert.ToString(row(shown.Columns.Cast(Of DataColumn).Single(Function(c) c.ColumnName.StartsWith(d))))).ToArray()
+    End Function
+
+    ''' <summary>Writes a sheet made for the try (headers in row 1, then the rows) and returns its path.</summary>
+    Private Shared Function Sheet(ByVal headers() As String, ByVal ParamArray rows()() As Object) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "h7-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Using book As New XLWorkbook()
+            Dim ws = book.Worksheets.Add("Sheet1")
+            For c As Integer = 0 To headers.Length - 1
+                ws.Cell(1, c + 1).Value = headers(c)
+            Next
+            For r As Integer = 0 To rows.Length - 1
+                For c As Integer = 0 To rows(r).Length - 1
+                    ws.Cell(r + 2, c + 1).Value = XLCellValue.FromObject(rows(r)(c))
+                Next
+            Next
+            book.SaveAs(path)
+        End Using
+        Return path
+    End Function
+
+    ''' <summary>The bytes of the attachment of that name in a mail the Outlook stand-in wrote (MIME, base64).</summary>
+    Private Shared Function Attachment(ByVal mail As String, ByVal name As String) As Byte()
+        Dim start As Integer = mail.IndexOf("filename=""" & name & """")
+        Assert.True(start >= 0, "no attachment " & name)
+        start = mail.IndexOf(vbCrLf & vbCrLf, start) + 4
+        Return Convert.FromBase64String(mail.Substring(start, mail.IndexOf("--", start) - start))
+    End Function
+
+    ''' <summary>The text operators of every page of a PDF (its content streams, unpacked).</summary>
+    Private Shared Function PdfText(ByVal pdf As Byte()) As String
+        Using doc = PdfSharp.Pdf.IO.PdfReader.Open(New IO.MemoryStream(pdf), PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+            Return String.Join(vbLf, doc.Pages.Cast(Of PdfSharp.Pdf.PdfPage).Select(Function(p) Text.Encoding.ASCII.GetString(p.Contents.CreateSingleContent().Stream.UnfilteredValue)))
+        End Using
+    End Function
+
+    Private Shared m_Failure As Exception
+
+    ''' <summary>OpenTab, with a failure of the step (an assertion) carried out of the window's message loop.</summary>
+    Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
+        m_Failure = Nothing
+        OpenTab(screen, title, Sub()
+                                   Try
+                                       stepOnScreen()
+                                   Catch ex As Exception
+                                       m_Failure = ex
+                                   End Try
+                               End Sub)
+        If m_Failure IsNot Nothing Then Throw New Exception(m_Failure.Message & " | messages: " & String.Join(" / ", Messages), m_Failure)
+    End Sub
+
+    ''' <summary>Answers the next file dialog (Mono's file chooser window) with that path.</summary>
+    Private Shared Sub ChooseFile(ByVal path As String)
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                      ' The file chooser is a window of Windows Forms itself, not one of the program's.
+                                      If Not open.Visible OrElse open.GetType().Assembly IsNot GetType(Form).Assembly Then Continue For
+                                      Dim nameBox As ComboBox = AllControls(open).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                      Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))
+                                      If nameBox Is Nothing OrElse okButton Is Nothing Then Continue For
+                                      poll.Stop()
+                                      nameBox.Text = path
+                                      okButton.PerformClick()
+                                      Return
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
+
+    Private Shared Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
+        Return root.Controls.Cast(Of Control).SelectMany(Function(c) (New Control() {c}).Concat(AllControls(c)))
+    End Function
+End Class

@@ -1,0 +1,270 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+
+' A screen of each of the portfolio, equity, transaction, capital, compliance, limit and matching
+' services, opened as its ribbon handler opens it: it lists the store's rows and saves a row that
+' its listing then shows.
+Public Class PortfolioAndTranServiceScreensTests
+
+    Private Shared Sub PressTool(ByVal root As Control, ByVal stripName As String, ByVal buttonName As String)
+        Find(Of ToolStrip)(root, stripName).Items(buttonName).PerformClick()
+    End Sub
+
+    Private Shared Function Listed(ByVal table As DataTable, ByVal column As String) As List(Of String)
+        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) CStr(If(IsDBNull(r(column)), "", r(column)))).ToList()
+    End Function
+
+    ' COMPLIANCE > AML > Client Status (SDFComplianceService): the client statuses are listed; a new
+    ' status needs its fund, and once saved the list shows it.
+    <Fact>
+    Public Sub ClientStatusAddsAStatusForAFundThatTheListShows()
+        SignIn()
+        Dim UC As New ObreRo.UcRAClientStatusList
+        Dim reason As String = "Reason " & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim before As List(Of String) = Nothing, after As DataTable = Nothing
+        Dim formMessages As String() = Nothing
+        OpenTab(UC, "Client Status",
+                Sub()
+                    Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(UC, "GridUC1")
+                    before = Listed(CType(grid._Grid.DataSource, DataTable), "qFundCode")
+                    WhenShown(Of ObreRo.FormRAClientStatus)(
+                        Sub(f)
+                            Find(Of ComboBoxEdit)(f, "CMBStatus").EditValue = "Watchlist"
+                            Find(Of ComboBoxEdit)(f, "CMBSource").EditValue = "Manual"
+                            Find(Of MemoEdit)(f, "txtReason").Text = reason
+                            ' The fund is required.
+                            Press(f, "btnSave")
+                            Assert.True(f.Visible)
+                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CMBFundCode").SetMyValue("FUND02")
+                            Press(f, "btnSave")
+                            formMessages = Messages.ToArray()
+                        End Sub)
+                    PressTool(grid, "ToolStripMain", "BtnNew1")
+                    after = CType(grid._Grid.DataSource, DataTable)
+                End Sub)
+        Assert.Contains("FUND03", before)
+        Assert.DoesNotContain("FUND02", before)
+        Assert.Equal({"Fund Code is required.", FendarenMultilingual.Class_EN_US.Str_NewClientStatusAdded}, formMessages)
+        Dim saved As DataRow() = after.Select("qFundCode = 'FUND02'")
+        Assert.Single(saved)
+        Assert.Equal("Watchlist", CStr(saved(0)("StatusType")))
+        Assert.Equal(reason, CStr(saved(0)("Reason")))
+        Assert.Equal(before.Count + 1, after.Rows.Count)
+    End Sub
+
+    Private Shared Function ViewOf(ByVal root As Control, ByVal gridName As String) As GridView
+        Return CType(Find(Of GridControl)(root, gridName).MainView, GridView)
+    End Function
+
+    Private Shared Function Column(ByVal view As GridView, ByVal field As String) As List(Of String)
+        Dim values As New List(Of String)
+        For i As Integer = 0 To view.RowCount - 1
+            values.Add(CStr(view.GetRowCellValue(i, field)))
+        Next
+        Return values
+    End Function
+
+    ' COMPLIANCE > Compliance Approval > Dealer Additional Limit Approval (LimitEngineService): the
+    ' requests of the business date are listed; one with no remarks is kept when the user declines to
+    ' save without them; an approved one gives the dealer the additional limit and leaves the list.
+    <Fact>
+    Public Sub DealerAdditionalLimitApprovalGivesTheDealerTheLimitAndDropsTheRequest()
+        SignIn()
+        Dim stamp As String = DateTime.Now.Ticks.ToString().Substring(10)
+        Dim dealer As String = "DL" & stamp
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        AppServer.Store.Insert("_FoAAABreachAprTrn", "qBreachID", "DA" & stamp, "TradeDate", bizDate, "qFundCode", dealer, "qStockCode", "EQT", "qProductType", "EQT", "BreachType", "DAL", "FaceValue", 150000, "ApprovalFlag", "P", "Remarks", "Block trade", "KeyInDate", bizDate)
+        AppServer.Store.Insert("_FoAAABreachAprTrn", "qBreachID", "DB" & stamp, "TradeDate", bizDate, "qFundCode", dealer, "qStockCode", "BND", "qProductType", "BND", "BreachType", "DAL", "FaceValue", 80000, "ApprovalFlag", "P", "Remarks", "", "KeyInDate", bizDate)
+        AppServer.Store.Insert("_Limit_TransactionLimitSdf", "qUserID", dealer, "ComplianceAssetClass", "EQT", "Type", "VALUE", "TransactionLimit", 100000, "AdditionalLimit", 0, "ActiveFlag", "true")
+        Dim UC As New ObreRo.UcRADALApproval
+        Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
+        Dim flagWithoutRemarks As String = Nothing
+        OpenTab(UC, "Dealer Additional Limit Approval",
+                Sub()
+                    Dim view As GridView = ViewOf(UC, "GridControl")
+                    before = Column(view, "qBreachID")
+                    view.FocusedRowHandle = before.IndexOf("DB" & stamp)
+                    Answers.Enqueue(DialogResult.No)
+                    Press(UC, "btnApprove")
+                    flagWithoutRemarks = CStr(AppServer.Store.Table("_FoAAABreachAprTrn").Select("qBreachID = 'DB" & stamp & "'")(0)("ApprovalFlag"))
+                    view.FocusedRowHandle = Column(view, "qBreachID").IndexOf("DA" & stamp)
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnApprove")
+                    after = Column(view, "qBreachID")
+                End Sub)
+        Assert.Contains("DA" & stamp, before)
+        Assert.Contains("DB" & stamp, before)
+        Assert.Equal("P", flagWithoutRemarks)
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_DealerAdditionalLimitApproved, Messages)
+        Dim approved As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select("qBreachID = 'DA" & stamp & "'")(0)
+        Assert.Equal("A", CStr(approved("ApprovalFlag")))
+        Assert.Equal("admin", CStr(approved("ApprovedBy")))
+        Assert.Equal(150000D, CDec(AppServer.Store.Table("_Limit_TransactionLimitSdf").Select("qUserID = '" & dealer & "'")(0)("AdditionalLimit")))
+        Assert.DoesNotContain("DA" & stamp, after)
+        Assert.Contains("DB" & stamp, after)
+    End Sub
+
+    ' PORTFOLIO > Transaction > Front Office Fee Adjustment (RadarStockService): with no stock chosen
+    ' there is nothing to save; a stock lists its trades not yet uploaded; a brokerage fee typed in
+    ' lowers the net proceeds, is saved with the trade (a matched trade marked for re-sending) and is
+    ' listed again.
+    <Fact>
+    Public Sub FeeAdjustmentSavesABrokerageFeeThatTheTradeListShows()
+        SignIn()
+        Dim UC As New ObreRo.UcRPFOFeeAdjustment
+        Dim listed As List(Of String) = Nothing, netProceed As Decimal = 0
+        Dim relisted As DataTable = Nothing
+        Dim emptyMessages As String() = Nothing
+        OpenTab(UC, "Front Office Fee Adjustment",
+                Sub()
+                    Press(UC, "BtnSave")
+                    emptyMessages = Messages.ToArray()
+                    Dim stock As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "CmbStock")
+                    stock.SetMyValue("5347")
+                    Dim view As GridView = ViewOf(UC, "GridTran")
+                    listed = Column(view, "qStkTrnID")
+                    Dim row As Integer = listed.IndexOf("STK11F0001")
+                    view.SetRowCellValue(row, "BrokerageFee", 250D)
+                    netProceed = CDec(view.GetRowCellValue(row, "NetProceed"))
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "BtnSave")
+                    stock.SetMyValue("5347")
+                    relisted = CType(Find(Of GridControl)(UC, "GridTran").DataSource, DataTable)
+                End Sub)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_NotDateSaved}, emptyMessages)
+        Assert.Equal({"STK11F0001", "STK11F0002"}, listed.OrderBy(Function(t) t).ToArray())
+        Assert.Equal(99750D, netProceed)
+        Assert.Contains("Adjustment Saved Successfully.", Messages)
+        Dim saved As DataRow = AppServer.Store.Table("FoEqtPositionTrn").Select("qStkTrnID = 'STK11F0001'")(0)
+        Assert.Equal(250D, CDec(saved("BrokerageFee")))
+        Assert.Equal("PA", CStr(saved("OmgeoFlag")))
+        Assert.Equal("RA", CStr(AppServer.Store.Table("FoEqtPositionTrn").Select("qStkTrnID = 'STK11F0002'")(0)("OmgeoFlag")))
+        Assert.Equal(99750D, CDec(relisted.Select("qStkTrnID = 'STK11F0001'")(0)("NetProceed")))
+        Assert.Equal(250D, CDec(relisted.Select("qStkTrnID = 'STK11F0001'")(0)("BrokerageFee")))
+    End Sub
+
+    ' PORTFOLIO > Transaction > Withdrawal Process (CapitalService): a request needs its fund; the
+    ' requests put to the grid are uploaded, one of a fund already in process cancelled with a
+    ' warning; the uploaded one then waits for approval and the approval list shows it.
+    <Fact>
+    Public Sub WithdrawalRequestIsUploadedAndListedForApproval()
+        SignIn()
+        Dim UC As New ObreRo.UCRPIPAMWithdrawalProcess
+        Dim remark As String = "Withdrawal " & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim entered As DataTable = Nothing, waiting As DataTable = Nothing
+        Dim saveText As String = Nothing
+        OpenTab(UC, "Withdrawal Process",
+                Sub()
+                    Press(UC, "btnToGrid")
+                    Dim fund As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode")
+                    For Each code As String In {"FUND01", "FUND04"}
+                        fund.SetMyValue(code)
+                        Find(Of RadioGroup)(UC, "rgType").SelectedIndex = 0
+                        Find(Of TextEdit)(UC, "txtRemark").Text = remark
+                        Press(UC, "btnToGrid")
+                    Next
+                    Answers.Enqueue(DialogResult.OK)
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnSave")
+                    entered = CType(Find(Of GridControl)(UC, "gcCapital").DataSource, DataTable).Copy()
+                    Press(UC, "btnNotifApproval")
+                    saveText = Find(Of SimpleButton)(UC, "btnSave").Text
+                    waiting = CType(Find(Of GridControl)(UC, "gcCapital").DataSource, DataTable)
+                End Sub)
+        Assert.Equal(FendarenMultilingual.Class_EN_US.Str_ValidateFail, Messages(0))
+        Assert.Contains("System cancelled 1 requests." & vbCrLf & "User may continue to upload the others.", Messages)
+        Assert.Contains("1 " & FendarenMultilingual.Class_EN_US.Str_RecordSaved, Messages)
+        Assert.Equal("Cancelled (Existing processing request)", CStr(entered.Select("qFundCode = 'FUND01' AND Remark = '" & remark & "'")(0)("Status")))
+        Dim stored As DataRow() = AppServer.Store.Table("TmpCYDATRAWithdrawalProcess").Select("Remarks = '" & remark & "'")
+        Assert.Single(stored)
+        Assert.Equal("FUND04", CStr(stored(0)("qFundCode")))
+        Assert.Equal("W", CStr(stored(0)("Status")))
+        Assert.Equal(FendarenMultilingual.Class_EN_US.Btn_Approve, saveText)
+        Dim listed As DataRow() = waiting.Select("Remark = '" & remark & "'")
+        Assert.Single(listed)
+        Assert.Equal("FUND04", CStr(listed(0)("qFundCode")))
+        Assert.Equal("Waiting Approval", CStr(listed(0)("Status")))
+        Assert.Equal("FULL", CStr(listed(0)("Type")))
+    End Sub
+
+    ' PORTFOLIO > Daily Cycle > Portfolio Holding Match > Settlement Leg (MatchingEngineService): with no
+    ' custodian nothing is saved; a custodian lists every transaction code with its settlement leg;
+    ' a changed leg is saved with the others and listed again.
+    <Fact>
+    Public Sub SettlementLegOfACustodianIsSavedAndListedAgain()
+        SignIn()
+        Dim UC As New ObreRo.UcRPPortHoldingMatch
+        Dim first As DataTable = Nothing, again As DataTable = Nothing
+        Dim blockedMessages As Integer = -1
+        OpenTab(UC, "Portfolio Holding Match",
+                Sub()
+                    WhenShown(Of ObreRo.FormPHMSettLegSetting)(
+                        Sub(f)
+                            Press(f, "BtnSave")
+                            blockedMessages = Messages.Count
+                            Dim custodian As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbCPCode")
+                            custodian.SetMyValue("TRU01")
+                            first = CType(Find(Of GridControl)(f, "GridSettLeg").DataSource, DataTable).Copy()
+                            Dim view As GridView = ViewOf(f, "GridSettLeg")
+                            view.SetRowCellValue(Column(view, "qTrnCode").IndexOf("TRN01"), "SettLeg", "1")
+                            Press(f, "BtnSave")
+                            custodian.SetMyValue("TRU01")
+                            again = CType(Find(Of GridControl)(f, "GridSettLeg").DataSource, DataTable)
+                        End Sub)
+                    Press(UC, "BtnSettLeq")
+                End Sub)
+        Assert.Equal(0, blockedMessages)
+        Assert.Equal("2", CStr(first.Select("qTrnCode = 'SP'")(0)("SettLeg")))
+        Assert.Equal("0", CStr(first.Select("qTrnCode = 'TRN01'")(0)("SettLeg")))
+        Assert.Equal("Transaction 1", CStr(first.Select("qTrnCode = 'TRN01'")(0)("TrnDesc")))
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_Done & "!", Messages)
+        Assert.Equal("1", CStr(again.Select("qTrnCode = 'TRN01'")(0)("SettLeg")))
+        Assert.Equal("2", CStr(again.Select("qTrnCode = 'SP'")(0)("SettLeg")))
+        Assert.Equal(first.Rows.Count, again.Rows.Count)
+        Assert.Equal(first.Rows.Count, AppServer.Store.Table("BoAAAPHMSettleLegSdf").Select("qCPCode = 'TRU01'").Length)
+    End Sub
+
+    ' PORTFOLIO > Setting > Strategy Wizard (SDFTranService): the models are listed with their stocks
+    ' summed up; a stock added to a model in its wizard (not without a stock chosen) is saved, and
+    ' the wizard and the list count it.
+    <Fact>
+    Public Sub StrategyWizardAddsAStockToAModelThatTheListCounts()
+        SignIn()
+        Dim list As New ObreRo.FormStrategyList
+        Dim before As Integer = -1, after As DataRow = Nothing
+        Dim keptOpen As Boolean = False
+        Dim wizardStocks As List(Of String) = Nothing, cashText As String = Nothing
+        OpenDialog(list, Sub()
+                             Dim view As GridView = ViewOf(list, "GridData")
+                             Dim row As Integer = Column(view, "qStrategyCode").IndexOf("MODEL11")
+                             before = CInt(view.GetRowCellValue(row, "StockCount"))
+                             view.FocusedRowHandle = row
+                             WhenShown(Of ObreRo.FormStrategyWizard)(
+                                 Sub(w)
+                                     WhenShown(Of ObreRo.FormStrategyPercent)(
+                                         Sub(p)
+                                             Press(p, "BtnSave")
+                                             keptOpen = p.Visible
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(p, "CmbStockCode").SetMyValue("5347")
+                                             Find(Of TextEdit)(p, "TxtPercent").EditValue = 30
+                                             Press(p, "BtnSave")
+                                         End Sub)
+                                     Press(w, "btnNew")
+                                     wizardStocks = Column(ViewOf(w, "GridStrategy"), "qStockCode")
+                                     cashText = Find(Of LabelControl)(w, "LblCashBalance").Text
+                                 End Sub)
+                             PressTool(list, "ToolStripMain", "BtnEdit")
+                             after = CType(Find(Of GridControl)(list, "GridData").DataSource, DataTable).Select("qStrategyCode = 'MODEL11'")(0)
+                         End Sub)
+        Assert.Equal(1, before)
+        Assert.True(keptOpen)
+        Assert.Equal({"1155", "5347"}, wizardStocks.OrderBy(Function(c) c).ToArray())
+        Assert.Equal("Cash Balance: 20%", cashText)
+        Assert.Equal(2, CInt(after("StockCount")))
+        Assert.Equal(80.0, CDbl(after("InvestmentPct")))
+        Assert.Equal(20.0, CDbl(after("CashBalance")))
+        Assert.Equal(30D, CDec(AppServer.Store.Table("aaAAAStrategyStockSdf").Select("qStrategyCode = 'MODEL11' AND qStockCode = '5347'")(0)("StrategyPercentage")))
+    End Sub
+
+End Class

@@ -1,0 +1,318 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports ObreRo
+
+' A screen of each pricing, processing, accounting, unit trust, cash, derivative, bond, loan and
+' property service, created as its ribbon handler creates it: it lists rows from the server and
+' saves a row that its listing then shows.
+Public Class PricingAndCashServiceScreensTests
+
+    Private Shared Function Listed(ByVal grid As GridControl, ByVal column As String) As List(Of String)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
+    End Function
+
+    Private Shared Sub PressTool(ByVal root As Control, ByVal stripName As String, ByVal buttonName As String)
+        Find(Of ToolStrip)(root, stripName).Items(buttonName).PerformClick()
+    End Sub
+
+    ' WhenShown, keeping a failure of the step on the dialog to be thrown once the screen is closed.
+    Private Shared m_DialogFailure As Exception
+
+    Private Shared Sub OnDialog(Of T As Form)(ByVal stepOnForm As Action(Of T))
+        m_DialogFailure = Nothing
+        WhenShown(Of T)(Sub(f)
+                            Try
+                                stepOnForm(f)
+                            Catch ex As Exception
+                                m_DialogFailure = ex
+                            End Try
+                        End Sub)
+    End Sub
+
+    Private Shared Sub ThrowDialogFailure()
+        If m_DialogFailure IsNot Nothing Then Throw New Exception("The step on the dialog failed: " & m_DialogFailure.Message & " (messages: " & String.Join(" | ", Messages) & ")", m_DialogFailure)
+    End Sub
+
+    ' PROPERTY > Parcel SDF: a property's parcels are listed; New opens the parcel form, which keeps
+    ' a parcel with blank fields unsaved, saves a filled one and the list shows it.
+    <Fact>
+    Public Sub PropertyParcelIsAddedAndListed()
+        SignIn()
+        Dim code As String = "PC" & DateTime.Now.ToString("HHmmssfff")
+        Dim uc As New UcRProParcelSDF
+        Dim stillOpenWhenBlank As Boolean = False
+        OpenTab(uc, "Parcel SDF", Sub()
+                                      uc.CmbStockCode.SetMyValue("PR001")
+                                      PressTool(uc, "ToolStrip1", "BtnRefresh")
+                                      Assert.Contains("PARCEL01", Listed(uc.GridParcel, "qParcelCode"))
+                                      Assert.DoesNotContain("PARCEL02", Listed(uc.GridParcel, "qParcelCode"))
+                                      WhenShown(Of FormRProParcel)(Sub(f)
+                                                                       f.BtnSave.PerformClick()
+                                                                       stillOpenWhenBlank = f.Visible
+                                                                       f.TxtParcelCode.Text = code
+                                                                       f.CmbParcelType.SetMyValue("SHOPLOT")
+                                                                       f.TxtLettableArea.Text = "1200"
+                                                                       f.CmbRentedFlag.Text = "True"
+                                                                       f.TxtRentPerSF.Text = "3.50"
+                                                                       f.TxtGrossRent.Text = "4200"
+                                                                       f.dtAgreementStartDate.DateTime = New Date(2026, 3, 1)
+                                                                       f.TxtRentFreePeriod.Text = "1"
+                                                                       f.TxtRentDeposit.Text = "8400"
+                                                                       f.CmbRentDepositType.SetMyValue("CASH")
+                                                                       f.TxtOtherDeposit.Text = "500"
+                                                                       f.CmbTenant.SetMyValue("CUST01")
+                                                                       f.dtLastBillingDate.DateTime = New Date(2026, 11, 1)
+                                                                       f.dtLastPaymentDate.DateTime = New Date(2026, 11, 5)
+                                                                       f.TxtNoOfPaymentMake.Text = "8"
+                                                                       f.TxtNoOfPaymentFailed.Text = "0"
+                                                                       f.TxtNoOfMonthOutstanding.Text = "0"
+                                                                       f.BtnSave.PerformClick()
+                                                                   End Sub)
+                                      PressTool(uc, "ToolStrip1", "BtnNew")
+                                      Assert.Contains(code, Listed(uc.GridParcel, "qParcelCode"))
+                                      Assert.Contains("PARCEL01", Listed(uc.GridParcel, "qParcelCode"))
+                                  End Sub)
+        Assert.True(stillOpenWhenBlank)
+        Assert.Equal(MainMdl.MYLanguage.Str_SuccessfullySaved, Assert.Single(Messages))
+        Dim stored As DataRow = AppServer.Store.Table("aaProParcelPdf").Rows.Cast(Of DataRow).Single(Function(r) Convert.ToString(r("qParcelCode")) = code)
+        Assert.Equal("PR001", Convert.ToString(stored("qStockCode")))
+        Assert.Equal("4200", Convert.ToString(stored("GrossRent")))
+    End Sub
+
+    ' UNIT PRICING > Fund Pool List: the umbrella funds are listed; New opens the umbrella fund form,
+    ' which refuses a fund whose currency differs from its pool fund's, and saves one that matches.
+    <Fact>
+    Public Sub UmbrellaFundIsAddedToAPoolOfItsCurrencyAndListed()
+        SignIn()
+        Dim uc As New UcBRILEBEXCuFundSdfList
+        Dim stillOpenOnOtherCurrency As Boolean = False
+        OpenTab(uc, "Umbrella Fund Pool List", Sub()
+                                                   Assert.Contains("UF01", Listed(uc.GridUC1._Grid, "uFundCode"))
+                                                   WhenShown(Of FormACuFundSdf)(Sub(f)
+                                                                                    f.cmbPoolID.SetMyValue("FUND04")
+                                                                                    f.cmbFundCode.SetMyValue("FUND03")
+                                                                                    Answers.Enqueue(DialogResult.Yes)
+                                                                                    f.btnSave.PerformClick()
+                                                                                    stillOpenOnOtherCurrency = f.Visible
+                                                                                    f.cmbFundCode.SetMyValue("FUND05")
+                                                                                    Answers.Enqueue(DialogResult.Yes)
+                                                                                    f.btnSave.PerformClick()
+                                                                                End Sub)
+                                                   uc.GridUC1._ToolBar.Items("BtnNew1").PerformClick()
+                                                   Dim codes As List(Of String) = Listed(uc.GridUC1._Grid, "uFundCode")
+                                                   Assert.Contains("FUND05", codes)
+                                                   Assert.DoesNotContain("FUND03", codes)
+                                                   Assert.Equal("FUND04", Listed(uc.GridUC1._Grid, "qPoolID")(codes.IndexOf("FUND05")))
+                                               End Sub)
+        Assert.True(stillOpenOnOtherCurrency)
+        Assert.Contains(Messages, Function(m) m.StartsWith("Umbrella Fund Currency must be the same as Pool Fund Currency - MYR"))
+        Assert.Contains(MainMdl.MYLanguage.Str_NewUFundAdded, Messages)
+    End Sub
+
+    ' BOND > Cancel Transaction: Enquiry lists the bond purchases not yet uploaded; Confirm with none
+    ' ticked is refused, a ticked one is cancelled (flagged AC on the server) and the list drops it.
+    <Fact>
+    Public Sub BondPurchaseIsCancelledAndLeavesTheList()
+        SignIn()
+        Dim uc As New UCRBTrnCancellation
+        Dim before As List(Of String) = Nothing
+        Dim after As List(Of String) = Nothing
+        OpenTab(uc, "Bond Transactions Cancelation", Sub()
+                                                         uc.CmbTranType.SelectedIndex = 0
+                                                         uc.btnEnquiry.PerformClick()
+                                                         before = Listed(uc.gcBond, "qBndTrnID")
+                                                         uc.btnCancelTrn.PerformClick()
+                                                         uc.gcBondView.SetRowCellValue(before.IndexOf("BNDC01"), "Selection", True)
+                                                         uc.btnCancelTrn.PerformClick()
+                                                         after = Listed(uc.gcBond, "qBndTrnID")
+                                                     End Sub)
+        Assert.Contains("BNDC01", before)
+        Assert.Contains("BNDC02", before)
+        Assert.DoesNotContain("BNDC03", before)
+        Assert.DoesNotContain("BNDC04", before)
+        Assert.Equal(New String() {MainMdl.MYLanguage.Str_NoSelectionContent, MainMdl.MYLanguage.Str_CancelSuccessfulContent}, Messages.ToArray())
+        Assert.DoesNotContain("BNDC01", after)
+        Assert.Contains("BNDC02", after)
+        Assert.Equal("AC", Convert.ToString(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = 'BNDC01'")(0)("Uploaded")))
+    End Sub
+
+    ' UNIT PRICING > Process Unit Pricing > Journal SDF: a journal group lists its journal codes; a code
+    ' changed in the grid is saved, and listing the group again shows it (the other group is untouched).
+    <Fact>
+    Public Sub UnitPricingJournalCodeIsChangedAndListedAgain()
+        SignIn()
+        Dim uc As New UcRUPProcUnitPricing
+        Dim accrualItems As List(Of String) = Nothing
+        Dim listedAgain As DataTable = Nothing
+        Dim clearedAfterSave As Boolean = False
+        OpenTab(uc, "Process Unit Pricing", Sub()
+                                                OnDialog(Of FormUnitPricingJournalSdf)(Sub(f)
+                                                                                            f.cmbJournalGrp.SelectedIndex = f.cmbJournalGrp.Properties.Items.IndexOf("ACR")
+                                                                                            accrualItems = Listed(f.gcUPJournal, "Items")
+                                                                                            Dim row As Integer = accrualItems.IndexOf("MngFee")
+                                                                                            f.gvUPJournal.SetRowCellValue(row, "DebitGLCode", "612500")
+                                                                                            f.BtnSave.PerformClick()
+                                                                                            clearedAfterSave = f.gcUPJournal.DataSource Is Nothing
+                                                                                            f.cmbJournalGrp.SelectedIndex = f.cmbJournalGrp.Properties.Items.IndexOf("ACR")
+                                                                                            listedAgain = CType(f.gcUPJournal.DataSource, DataTable)
+                                                                                        End Sub)
+                                                uc.btnUPJournalSDF.PerformClick()
+                                            End Sub)
+        ThrowDialogFailure()
+        Assert.True(accrualItems IsNot Nothing, "The journal form was not shown: " & String.Join(" | ", Messages))
+        Assert.Contains("MngFee", accrualItems)
+        Assert.Contains("TrusteeFee", accrualItems)
+        Assert.Equal(2, accrualItems.Count)
+        Assert.True(clearedAfterSave)
+        Assert.Equal(MainMdl.MYLanguage.Str_Done & "!", Assert.Single(Messages))
+        Assert.Equal("612500", CStr(listedAgain.Select("Items = 'MngFee'")(0)("DebitGLCode")))
+        Assert.Equal("611000", CStr(listedAgain.Select("Items = 'TrusteeFee'")(0)("DebitGLCode")))
+        Assert.Equal("220000", CStr(AppServer.Store.Table("BoAAAUPricingJournalSdf").Select("JournalGrp = 'PMT' AND Items = 'MngFee'")(0)("DebitGLCode")))
+    End Sub
+
+    ' CASH > Cash Flow Management: Load lists the cash flows of the chosen currency; Save with none
+    ' ticked is refused, a ticked flow's settlement leg flag is saved and the reloaded list shows it.
+    <Fact>
+    Public Sub CashFlowSettlementLegIsSavedAndListedAgain()
+        SignIn()
+        Dim uc As New UCRCCashFlowManagement
+        Dim cashIds As List(Of String) = Nothing
+        Dim reloaded As DataTable = Nothing
+        OpenTab(uc, "Cash Flow Management", Sub()
+                                                uc.cmbCurrency.SetMyValue("SGD")
+                                                uc.btnLoadAll.PerformClick()
+                                                cashIds = Listed(uc.grdTrn, "qCshID")
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                uc.btnSave.PerformClick()
+                                                Dim row As Integer = cashIds.IndexOf("CFM002")
+                                                uc.grdCashFlowTrn.SetRowCellValue(row, "Selection", True)
+                                                uc.grdCashFlowTrn.SetRowCellValue(row, "SettlementLegFlag", "1")
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                uc.btnSave.PerformClick()
+                                                reloaded = CType(uc.grdTrn.DataSource, DataTable)
+                                            End Sub)
+        Assert.Contains("CFM001", cashIds)
+        Assert.Contains("CFM002", cashIds)
+        Assert.DoesNotContain("CFM003", cashIds)
+        Assert.Contains(MainMdl.MYLanguage.Str_NoRecordSelected, Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_RecordSaved, Messages)
+        Assert.Equal("1", CStr(reloaded.Select("qCshID = 'CFM002'")(0)("SettlementLegFlag")))
+        Assert.Equal("0", CStr(reloaded.Select("qCshID = 'CFM001'")(0)("SettlementLegFlag")))
+        Assert.Equal("1", Convert.ToString(AppServer.Store.Table("aaAAACashFlowTrn").Select("qCshID = 'CFM002'")(0)("SettlementLegFlag")))
+    End Sub
+
+    ' CASH > Non-Omnibus Placement > Buffer Setting: the funds' cash buffers are listed; New opens the
+    ' buffer form, which keeps a buffer with no amounts unsaved, saves a filled one and the list shows it.
+    <Fact>
+    Public Sub CashBufferIsAddedAndListed()
+        SignIn()
+        Dim uc As New UcRCBoCashPlacement()
+        Dim funds As List(Of String) = Nothing
+        Dim afterSave As DataTable = Nothing
+        Dim stillOpenWhenBlank As Boolean = False
+        OpenTab(uc, "Non-Omnibus Placement", Sub()
+                                                 OnDialog(Of FormBufferSetting)(Sub(list)
+                                                                                    Dim grid As GridUC = Find(Of GridUC)(list, "GridUC1")
+                                                                                    funds = Listed(grid._Grid, "qFundCode")
+                                                                                    WhenShown(Of FormBufferEditing)(Sub(f)
+                                                                                                                        f.txtExtCode.SetMyValue("FUND02")
+                                                                                                                        f.BtnSave.PerformClick()
+                                                                                                                        stillOpenWhenBlank = f.Visible
+                                                                                                                        f.txtStockCode.Text = "5"
+                                                                                                                        f.txtSource.Text = "100000"
+                                                                                                                        f.BtnSave.PerformClick()
+                                                                                                                    End Sub)
+                                                                                    grid._ToolBar.Items("BtnNew1").PerformClick()
+                                                                                    afterSave = CType(grid._Grid.DataSource, DataTable)
+                                                                                End Sub)
+                                                 uc.btnBufferSetting.PerformClick()
+                                             End Sub)
+        ThrowDialogFailure()
+        Assert.Contains("FUND01", funds)
+        Assert.DoesNotContain("FUND02", funds)
+        Assert.True(stillOpenWhenBlank)
+        Assert.Contains(MainMdl.MYLanguage.Str_SuccessfullySaved, Messages)
+        Assert.Equal("5", CStr(afterSave.Select("qFundCode = 'FUND02'")(0)("BufferPercentage")))
+        Assert.Equal("100000", CStr(afterSave.Select("qFundCode = 'FUND02'")(0)("BufferAbsolute")))
+    End Sub
+
+    ' PORTFOLIO > Yield Curve: Search needs a benchmark; a date with no curve gives a first tenor row,
+    ' whose yield is saved, and searching the date again lists it (the other dates are not listed).
+    <Fact>
+    Public Sub YieldCurveOfANewDateIsSavedAndListedAgain()
+        SignIn()
+        Dim valueDate As Date = New Date(2031, 1, 1).AddDays(New Random().Next(0, 3000))
+        Dim frmYC As New FormYieldCurve
+        Dim rowsWithoutBenchmark As Integer = -1
+        Dim listedAgain As DataTable = Nothing
+        OpenDialog(frmYC, Sub()
+                              frmYC.CmbBenchmarkCode.SetMyValue("")
+                              frmYC.BtnSearch.PerformClick()
+                              rowsWithoutBenchmark = frmYC.gcYieldView.RowCount
+                              frmYC.CmbBenchmarkCode.SetMyValue("BENCHM01")
+                              frmYC.dtpStartDate.DateTime = valueDate
+                              frmYC.dtpEndDate.DateTime = valueDate
+                              frmYC.BtnSearch.PerformClick()
+                              Assert.Equal(1, frmYC.gcYieldView.RowCount)
+                              frmYC.gcYieldView.SetRowCellValue(0, "Yield", 3.25)
+                              Answers.Enqueue(DialogResult.Yes)
+                              frmYC.BtnSave.PerformClick()
+                              frmYC.CmbBenchmarkCode.SetMyValue("BENCHM01")
+                              frmYC.dtpStartDate.DateTime = valueDate
+                              frmYC.dtpEndDate.DateTime = valueDate
+                              frmYC.BtnSearch.PerformClick()
+                              listedAgain = CType(frmYC.gcYield.DataSource, DataTable)
+                          End Sub)
+        Assert.Equal(0, rowsWithoutBenchmark)
+        Assert.Contains(MainMdl.MYLanguage.Str_ScriptListSaved, Messages)
+        Dim row As DataRow = Assert.Single(listedAgain.Rows.Cast(Of DataRow))
+        Assert.Equal(valueDate, CDate(row("ValueDate")))
+        Assert.Equal(1.0, CDbl(row("TenorYr")))
+        Assert.Equal(3.25, CDbl(row("Yield")), 6)
+    End Sub
+
+    ' PORTFOLIO > Transaction Approval, manual journals: the pending journals of the date are listed;
+    ' one keyed in by the approver is refused, another is approved (on the server) and leaves the
+    ' pending list.
+    <Fact>
+    Public Sub ManualJournalIsApprovedAndLeavesThePendingList()
+        SignIn()
+        ' A company that approves its transactions (the sample company does not).
+        AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "True")
+        Dim uc As New UcRPTranApproval
+        Dim pending As New List(Of String)
+        Dim pendingAfter As New List(Of String)
+        Try
+            OpenTab(uc, "Transaction Approval", Sub()
+                                                    uc.DtBizDate.DateTime = New Date(2026, 12, 21)
+                                                    uc.CmbCAClass.SelectedIndex = 6
+                                                    For i As Integer = 0 To uc.GridViewTran.RowCount - 1
+                                                        pending.Add(CStr(uc.GridViewTran.GetRowCellValue(i, "DealID")))
+                                                    Next
+                                                    Dim own As Integer = pending.IndexOf("JVH14A")
+                                                    uc.GridViewTran.FocusedRowHandle = own
+                                                    uc.GridViewTran.SelectRow(own)
+                                                    uc.BtnApprove.PerformClick()
+                                                    uc.GridViewTran.UnselectRow(own)
+                                                    Dim other As Integer = pending.IndexOf("JVH14B")
+                                                    uc.GridViewTran.FocusedRowHandle = other
+                                                    uc.GridViewTran.SelectRow(other)
+                                                    Answers.Enqueue(DialogResult.Yes)
+                                                    uc.BtnApprove.PerformClick()
+                                                    For i As Integer = 0 To uc.GridViewTran.RowCount - 1
+                                                        pendingAfter.Add(CStr(uc.GridViewTran.GetRowCellValue(i, "DealID")))
+                                                    Next
+                                                End Sub)
+        Finally
+            AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "False")
+        End Try
+        Assert.Equal(New String() {"JVH14A", "JVH14A", "JVH14B", "JVH14B"}, pending.OrderBy(Function(j) j).ToArray())
+        Assert.Contains("Dealer ID must be different with Approver ID", Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_SuccessfullySaved, Messages)
+        Assert.Equal(New String() {"JVH14A", "JVH14A"}, pendingAfter.ToArray())
+        Dim journals As DataRow() = AppServer.Store.Table("BoAAAManualJournalTrn").Select("JournalID IN ('JVH14A', 'JVH14B')")
+        Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
+    End Sub
+
+End Class
