@@ -58,7 +58,7 @@ Public Class FormReOpenMultiFund
             For Each dr As DataRow In m_DT.Rows
                 If CBool(dr("Select")) Then
                     lstFund.Add(CStr(dr("qFundCode")))
-                    lstDate.Add(Format(dr("qValDate"), "d-MMM-yyyy"))
+                    lstDate.Add(Format(CDate(dr("qValDate")), "d-MMM-yyyy"))
                 End If
             Next
             If lstFund.Count = 0 Then Exit Sub

@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of BoAAAGSTPaymentTrnRow)
 
             Public Sub New()
-                MyBase.New("BoAAAGSTPaymentTrn", "CPGSTNo", GetType(String), "CancelDate", GetType(DateTime), "EntryDate", GetType(DateTime), "GSTAmt", GetType(Decimal), "OriginalInv", GetType(String), "PayDate", GetType(DateTime), "Remarks", GetType(String), "ServAmt", GetType(Decimal), "SettCurrency", GetType(String), "TaxCode", GetType(String), "UploadDesc", GetType(String), "UploadFlag", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qInvNo", GetType(String), "qPaymentType", GetType(String), "qRecType", GetType(String))
+                MyBase.New("BoAAAGSTPaymentTrn", "CPGSTNo", GetType(String), "CancelDate", GetType(DateTime), "EntryDate", GetType(DateTime), "GSTAmt", GetType(Decimal), "OriginalInv", GetType(String), "PayDate", GetType(DateTime), "Remarks", GetType(String), "ServAmt", GetType(Decimal), "SettCurrency", GetType(String), "TaxCode", GetType(String), "UploadFlag", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qInvNo", GetType(String), "qPaymentType", GetType(String), "qRecType", GetType(String))
             End Sub
 
             Public Function NewBoAAAGSTPaymentTrnRow() As BoAAAGSTPaymentTrnRow

@@ -284,8 +284,27 @@ Namespace Services
             SaveSent(TransferData)
         End Sub
 
+        ''' <summary>
+        ''' Writes each GST payment row sent into BoAAAGSTPaymentTrn under its invoice number (a row
+        ''' without one gets the next "GST" number), the names sent mapped to the stored ones; Uploaded
+        ''' is the row's status (0 pending, 1 uploaded, -1 cancelled: stamped with its cancel date).
+        ''' </summary>
         Public Sub SaveGSTPmt(ByVal DT As DataTable, ByVal p1 As Boolean, ByVal p2 As Integer, ByVal p3 As String) Implements IProcessingService.SaveGSTPmt
-            SaveSent(DT)
+            If DT Is Nothing Then Return
+            Dim sent As Func(Of DataRow, String, Object) = Function(r, c) If(DT.Columns.Contains(c), r(c), Nothing)
+            For Each row As DataRow In DT.Rows
+                Dim invNo As String = If(Text(sent(row, "qInvNo")), "").Trim()
+                If invNo = "" Then invNo = NextNo("GST")
+                Dim uploaded As Object = sent(row, "Uploaded")
+                Dim isNew As Boolean = CountRows("BoAAAGSTPaymentTrn", "qInvNo", invNo) = 0
+                Upsert("BoAAAGSTPaymentTrn", 1, "qInvNo", invNo, "qFundCode", sent(row, "qFundCode"), "SettCurrency", sent(row, "SettCurr"),
+                       "GSTAmt", sent(row, "GSTAmt"), "ServAmt", sent(row, "ServAmt"), "UploadFlag", If(IsDBNull(uploaded) OrElse uploaded Is Nothing, 0, uploaded),
+                       "qPaymentType", sent(row, "PmtTypeCode"), "qRecType", sent(row, "PmtRecType"), "TaxCode", sent(row, "TaxCode"),
+                       "PayDate", sent(row, "PayDate"), "OriginalInv", sent(row, "OriginalInv"), "Remarks", sent(row, "Remarks"),
+                       "qCPCode", sent(row, "qCPCode"), "CPGSTNo", sent(row, "CPGSTNo"))
+                If isNew Then Upsert("BoAAAGSTPaymentTrn", 1, "qInvNo", invNo, "EntryDate", Date.Now)
+                If Text(uploaded) = "-1" Then Upsert("BoAAAGSTPaymentTrn", 1, "qInvNo", invNo, "CancelDate", Date.Today)
+            Next
         End Sub
 
         Public Sub SaveIRSTrn(ByVal DTIRS As DataTable, ByVal GetIRSDerType As String, ByVal StockCode As String, ByVal TrnCode As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal PayDate As Date, ByVal MaturityDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal PurchaseDate As Date, ByVal CPCode As String, ByVal SettCurr As String, ByVal FixedRate As Decimal, ByVal ExcelBasis As Integer, ByVal Frequency As String, ByVal FloatIndex As String, ByVal FloatRate As Decimal, ByVal LCDFloatRate As Decimal, ByVal Remarks As String, ByVal ValCode As String, ByVal CRate As Decimal, ByVal CSwapRate As Decimal, ByVal CLCDRate As Decimal, ByVal CLCDSwapRate As Decimal, ByVal CFloatIndex As String, ByVal CSwapFloatIndex As String, ByVal IntInAdv As Boolean, ByVal TrnID As String) Implements IProcessingService.SaveIRSTrn

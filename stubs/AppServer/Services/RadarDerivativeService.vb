@@ -54,7 +54,7 @@ Namespace Services
         End Function
 
         Public Function GetCurGrpID(ByVal FOGrpID As String) As DsProDevFo.FoCurOrderTrnDataTable Implements IRadarDerivativeService.GetCurGrpID
-            Return Filtered(New DsProDevFo.FoCurOrderTrnDataTable)
+            Return Filtered(New DsProDevFo.FoCurOrderTrnDataTable, "qGroupID", FOGrpID)
         End Function
 
         Public Function GetCurHedgeFWDMstDrill(ByVal FundCode As String, ByVal Currency As String) As DsProDevFo.pGetCurHedgeFWDMstListDataTable Implements IRadarDerivativeService.GetCurHedgeFWDMstDrill

@@ -190,7 +190,7 @@ Namespace Services
         End Function
 
         Public Function GetGSTByUploadFlag(ByVal arg0 As Integer) As DataTable Implements IRadarPortFolioService.GetGSTByUploadFlag
-            Return Listing("GetGSTByUploadFlag")
+            Return Listing("BoAAAGSTPaymentTrn", "UploadFlag", arg0.ToString())
         End Function
 
         Public Function GetGSTClientSdfByClientCode(ByVal ClientCode As String) As DsProGenGST.aaAAAGSTClientSdfDataTable Implements IRadarPortFolioService.GetGSTClientSdfByClientCode
@@ -202,7 +202,7 @@ Namespace Services
         End Function
 
         Public Function GetGSTTrnByFundNPayDate(ByVal Fund As String, ByVal PayDateFrom As Date, ByVal PayDateTo As Date, ByVal UploadSts As Integer) As DsProGenGST.BoAAAGSTPaymentTrnDataTable Implements IRadarPortFolioService.GetGSTTrnByFundNPayDate
-            Return ListRows(New DsProGenGST.BoAAAGSTPaymentTrnDataTable, "qFundCode", KeyOrAll(Fund))
+            Return FilteredBetween(New DsProGenGST.BoAAAGSTPaymentTrnDataTable, "PayDate", PayDateFrom, PayDateTo, "qFundCode", KeyOrAll(Fund), "UploadFlag", UploadSts.ToString())
         End Function
 
         Public Function GetInvEvtGrpIDLookup(ByVal EvtDecID As String, ByVal Top As Integer) As DsProEqtBo.InvEventLookupDataTable Implements IRadarPortFolioService.GetInvEvtGrpIDLookup

@@ -41,8 +41,9 @@ Namespace DevExpress.XtraSplashScreen
             f.Refresh()
         End Sub
 
+        ''' <summary>Closes the wait form if one is open (its callers close "any open wait form" before showing one).</summary>
         Public Shared Sub CloseForm()
-            CloseForm(True)
+            CloseForm(False)
         End Sub
 
         Public Shared Sub CloseForm(throwExceptionIfAlreadyClosed As Boolean)

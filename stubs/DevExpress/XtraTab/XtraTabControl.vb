@@ -85,6 +85,8 @@ Namespace DevExpress.XtraTab
             Finally
                 m_Syncing = False
             End Try
+            ' Mono keeps the selected index when the selected header is taken out, without showing the page now at it.
+            If SelectedTab IsNot Nothing AndAlso Not SelectedTab.Visible Then SelectedTab.Show()
             CheckSelection()
         End Sub
 

@@ -143,6 +143,12 @@ Namespace DevExpress.XtraWizard
             UpdateCommands()
         End Sub
 
+        ' Button texts set after construction (a form's own captions) show once the wizard is shown.
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            UpdateCommands()
+        End Sub
+
         Private Sub MoveTo(target As BaseWizardPage, dir As Direction)
             Dim current As BaseWizardPage = SelectedPage
             If target Is Nothing OrElse current Is Nothing Then Return

@@ -1,0 +1,96 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports ObreRo
+
+' The currency forward listing dialogs that the forward screens create and that no file of the first
+' commit defined (../shared/inventory/unreached.txt, section F), each opened as its caller opens it.
+Public Class JoinedForwardScreensTests
+
+    <Fact>
+    Public Sub ForwardAllocationListShowsTheGroupPickedInTheDealListing()
+        SignIn()
+        ' as BtnRDFWDAllocation_ItemClick
+        Dim uc As New UcRPCurrencyForward
+        Dim groups As List(Of String) = Nothing
+        OpenTab(uc, "Currency Forward Allocation", Sub()
+                                                       WhenShown(Of FormCurrencyFwdDealEntry)(Sub(dialog)
+                                                                                                  Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                                                                  groups = Column(grid, "qGroupID")
+                                                                                                  Focus(grid, groups.IndexOf("FWDGRPJ1"))
+                                                                                                  Press(dialog, "BtnOK")
+                                                                                              End Sub)
+                                                       Press(uc, "btnList")
+                                                       Assert.Equal("FWDGRPJ1", uc.txtGroupID.Text)
+                                                   End Sub)
+        Assert.Contains("GROUP01", groups)
+    End Sub
+
+    <Fact>
+    Public Sub ForwardAllocationListHoldingLoadsThePickedHoldingAsAClose()
+        SignIn()
+        Dim uc As New UcRPCurrencyForward
+        OpenTab(uc, "Currency Forward Allocation", Sub()
+                                                       WhenShown(Of FormCurrencyFwdHolding)(Sub(dialog)
+                                                                                                Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                                                                Dim ids = Column(grid, "qMasterID")
+                                                                                                Assert.Contains("FWDMSTJ2", ids)
+                                                                                                Focus(grid, ids.IndexOf("FWDMSTJ1"))
+                                                                                                Press(dialog, "BtnOK")
+                                                                                            End Sub)
+                                                       Press(uc, "btnListHolding")
+                                                       Assert.Equal("FWD Close", uc.txtTrnCode.Text)
+                                                       Assert.Equal({"FWDMSTJ1"}, Column(uc.GridControl1, "qMasterID").ToArray())
+                                                       Assert.Equal("CNFWDJ1", Find(Of TextEdit)(uc, "txtRefNo").Text)
+                                                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ForwardDealEntryEditLoadsThePickedCloseWithItsFaceValueTurned()
+        SignIn()
+        ' as BtnRPCcyFwdBO_ItemClick
+        Dim myUc As New UcRPCurrencyForwardBO()
+        OpenTab(myUc, "Currency Forward Deal Entry", Sub()
+                                                         WhenShown(Of FormFWDTrnListing)(Sub(dialog)
+                                                                                             Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                                                             Focus(grid, Column(grid, "qMasterID").IndexOf("FWDMSTJ2"))
+                                                                                             Press(dialog, "BtnOK")
+                                                                                         End Sub)
+                                                         Press(myUc, "btnEdit")
+                                                         Assert.Equal("FWDMSTJ2", myUc.txtMasterID.Text)
+                                                         Assert.Equal("FWDGRPJ2", myUc.txtGroupID.Text)
+                                                         Assert.Equal(1, myUc.rgOpenClose.SelectedIndex)
+                                                         Assert.Equal(30000D, CDec(myUc.CalcFaceValue.EditValue))
+                                                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ForwardDealEntryListHoldingCancelledResetsTheCloseWithTheFirstTypeLocked()
+        SignIn()
+        Dim myUc As New UcRPCurrencyForwardBO()
+        OpenTab(myUc, "Currency Forward Deal Entry", Sub()
+                                                         myUc.rgOpenClose.SelectedIndex = 1
+                                                         WhenShown(Of FormCurrencyFwdHolding)(Sub(dialog)
+                                                                                                  Assert.Contains("FWDMSTJ1", Column(Find(Of GridControl)(dialog, "Grid_Data"), "qMasterID"))
+                                                                                                  Press(dialog, "BtnCancel")
+                                                                                              End Sub)
+                                                         Press(myUc, "btnListHolding")
+                                                         Assert.Equal(1, myUc.rgOpenClose.SelectedIndex)
+                                                         Assert.Equal(0, myUc.cmbTrnType.SelectedIndex)
+                                                         Assert.False(myUc.cmbTrnType.Enabled)
+                                                         Assert.Equal("", myUc.txtMasterID.Text)
+                                                     End Sub)
+    End Sub
+
+    Private Shared Sub Focus(ByVal grid As GridControl, ByVal rowHandle As Integer)
+        Assert.True(rowHandle >= 0)
+        CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = rowHandle
+    End Sub
+
+    ''' <summary>The values of one column of the rows the grid shows.</summary>
+    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
+        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
+        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
+        Assert.NotNull(table)
+        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
+    End Function
+End Class
