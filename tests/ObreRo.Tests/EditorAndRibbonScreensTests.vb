@@ -9,13 +9,11 @@ Imports ObreRo
 ' closed again, and the Portfolio Fund Group Wizard stepping through its pages.
 Public Class EditorAndRibbonScreensTests
 
-    Private Shared ReadOnly s_MainModule As Type = GetType(FormLogin).Assembly.GetType("ObreRo.MainMdl")
-
     ' ---- The main window: ribbon pages, a screen opened as a tab and closed ----
 
     <Fact>
     Public Sub TheRibbonShowsItsPagesAndOpensAScreenAsATabThatIsClosed()
-        Dim main As FormOnePortFolioMain = StartMainWindow()
+        Dim main As FormOnePortFolioMain = MainWindowTests.StartMainWindow()
         Dim pages As New List(Of String)
         Dim opened As String = Nothing, keptOnNo As Boolean, closedOnYes As Boolean, homeKept As Boolean
         RunMainWindow(main, Sub()
@@ -92,17 +90,6 @@ Public Class EditorAndRibbonScreensTests
 
     ' ---- Helpers ----
 
-    ''' <summary>What Sub Main does once Authenticate returns True, up to Application.Run (as MainWindowTests does).</summary>
-    Private Shared Function StartMainWindow() As FormOnePortFolioMain
-        SignIn()
-        Dim wait As New FormWaiting
-        wait.Show()
-        wait.Visible = False
-        s_MainModule.GetField("FormWait").SetValue(Nothing, wait)
-        Dim main As New FormOnePortFolioMain
-        s_MainModule.GetField("FormMainInstance").SetValue(Nothing, main)
-        Return main
-    End Function
 
     ''' <summary>Runs the main window while the step runs; the warning message it shows on Load is closed.</summary>
     Private Shared Sub RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action)
@@ -153,7 +140,4 @@ Public Class EditorAndRibbonScreensTests
         Return found
     End Function
 
-    Private Shared Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
-        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
 End Class

@@ -256,26 +256,4 @@ Public Class ExportAndUploadScreensTests
         If m_Failure IsNot Nothing Then Throw New Exception(m_Failure.Message & " | messages: " & String.Join(" / ", Messages), m_Failure)
     End Sub
 
-    ''' <summary>Answers the next file dialog (Mono's file chooser window) with that path.</summary>
-    Private Shared Sub ChooseFile(ByVal path As String)
-        Dim poll As New Timer With {.Interval = 50}
-        AddHandler poll.Tick, Sub()
-                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                      ' The file chooser is a window of Windows Forms itself, not one of the program's.
-                                      If Not open.Visible OrElse open.GetType().Assembly IsNot GetType(Form).Assembly Then Continue For
-                                      Dim nameBox As ComboBox = AllControls(open).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                      Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))
-                                      If nameBox Is Nothing OrElse okButton Is Nothing Then Continue For
-                                      poll.Stop()
-                                      nameBox.Text = path
-                                      okButton.PerformClick()
-                                      Return
-                                  Next
-                              End Sub
-        poll.Start()
-    End Sub
-
-    Private Shared Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
-        Return root.Controls.Cast(Of Control).SelectMany(Function(c) (New Control() {c}).Concat(AllControls(c)))
-    End Function
 End Class

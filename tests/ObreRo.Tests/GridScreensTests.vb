@@ -149,28 +149,6 @@ Public Class GridScreensTests
         Return Find(Of GridControl)(root, gridName).Controls.OfType(Of Label)().First().Text
     End Function
 
-    ''' <summary>Answers the next file dialog (Mono's file chooser window) with that path.</summary>
-    Private Shared Sub ChooseFile(ByVal path As String)
-        Dim poll As New Timer With {.Interval = 50}
-        AddHandler poll.Tick, Sub()
-                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                      If Not open.Visible Then Continue For
-                                      Dim nameBox As ComboBox = AllControls(open).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                      Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))
-                                      If nameBox Is Nothing OrElse okButton Is Nothing Then Continue For
-                                      poll.Stop()
-                                      nameBox.Text = path
-                                      okButton.PerformClick()
-                                      Return
-                                  Next
-                              End Sub
-        poll.Start()
-    End Sub
-
-    Private Shared Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
-        Return root.Controls.Cast(Of Control).SelectMany(Function(c) (New Control() {c}).Concat(AllControls(c)))
-    End Function
-
     ''' <summary>Clicks a row of the grid, as the user does.</summary>
     Private Shared Sub ClickRow(ByVal root As Control, ByVal gridName As String, ByVal rowHandle As Integer)
         Dim table As DataGridView = TableOf(root, gridName)

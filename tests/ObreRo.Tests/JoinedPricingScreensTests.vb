@@ -93,7 +93,4 @@ Public Class JoinedPricingScreensTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
-        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
 End Class

@@ -193,17 +193,8 @@ Public Class LookUpAndEventScreensTests
         OpenTab(uc, "Income Distribution Event", Sub()
                                                      uc.xtcEvent.SelectedTabPage = uc.xtpManualEvent
                                                      ' The file is chosen in the open-file dialog the button shows.
-                                                     Dim watch As New Timer With {.Interval = 200}
-                                                     AddHandler watch.Tick, Sub()
-                                                                                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name.Contains("DialogForm"))
-                                                                                If dialog Is Nothing Then Return
-                                                                                watch.Stop()
-                                                                                Descendants(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                                                                                Descendants(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                                                                            End Sub
-                                                     watch.Start()
+                                                     ChooseFile(path)
                                                      Press(uc, "btnManualBatchUpload")
-                                                     watch.Stop()
                                                      Dim lines As List(Of DataRow) = Rows(Find(Of GridControl)(uc, "gcIncDistManual"))
                                                      Assert.Equal({"FUND01", "FUND02"}, lines.Select(Function(r) CStr(r("qFundCode"))).ToArray())
                                                      Assert.Equal(750.25D, CDec(lines(0)("GrossProceed")))
@@ -241,12 +232,9 @@ Public Class LookUpAndEventScreensTests
         Dim box As ComboBox = lookUp.Controls.OfType(Of ComboBox)().First()
         box.Focus()
         box.Text = text
-        Dim other As Control = Descendants(root).First(Function(c) TypeOf c Is Button AndAlso c.CanFocus AndAlso Not lookUp.Contains(c))
+        Dim other As Control = AllControls(root).First(Function(c) TypeOf c Is Button AndAlso c.CanFocus AndAlso Not lookUp.Contains(c))
         other.Focus()
         Application.DoEvents()
     End Sub
 
-    Private Shared Function Descendants(ByVal root As Control) As IEnumerable(Of Control)
-        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
-    End Function
 End Class

@@ -11,7 +11,7 @@ Public Class MainWindowTests
     Private Shared ReadOnly s_MainModule As Type = GetType(FormLogin).Assembly.GetType("ObreRo.MainMdl")
 
     ''' <summary>What Sub Main does once Authenticate returns True, up to Application.Run.</summary>
-    Private Shared Function StartMainWindow() As FormOnePortFolioMain
+    Friend Shared Function StartMainWindow() As FormOnePortFolioMain
         SignIn()
         Dim wait As New FormWaiting
         wait.Show()

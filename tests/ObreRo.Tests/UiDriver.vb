@@ -82,14 +82,33 @@ Public Module UiDriver
     ''' <summary>The home tab of a closed window refreshes its dashboard from a worker every 5 minutes,
     ''' on controls gone by then: its loop is ended (the worker leaves when it next wakes).</summary>
     Public Sub StopDashboard(ByVal window As Control)
-        For Each home As ObreRo.UcRPMain In All(window).OfType(Of ObreRo.UcRPMain)()
+        For Each home As ObreRo.UcRPMain In AllControls(window).OfType(Of ObreRo.UcRPMain)()
             GetType(ObreRo.UcRPMain).GetField("iBgWLoop", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(home, 0)
         Next
     End Sub
 
-    Private Function All(ByVal root As Control) As IEnumerable(Of Control)
-        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) (New Control() {c}).Concat(All(c)))
+    ''' <summary>The control and all the controls inside it, at any depth.</summary>
+    Public Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
+        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) (New Control() {c}).Concat(AllControls(c)))
     End Function
+
+    ''' <summary>Answers the next file dialog (Mono's file chooser, a window of Windows Forms itself) with that path.</summary>
+    Public Sub ChooseFile(ByVal path As String)
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                      If Not open.Visible OrElse open.GetType().Assembly IsNot GetType(Form).Assembly Then Continue For
+                                      Dim nameBox As ComboBox = AllControls(open).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                      Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))
+                                      If nameBox Is Nothing OrElse okButton Is Nothing Then Continue For
+                                      poll.Stop()
+                                      nameBox.Text = path
+                                      okButton.PerformClick()
+                                      Return
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
 
     ''' <summary>Shows a dialog as its ribbon handler does (ShowDialog), signed in, while the step runs.</summary>
     Public Sub OpenDialog(ByVal dialog As Form, ByVal stepOnDialog As Action)
