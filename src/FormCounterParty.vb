@@ -2,9 +2,10 @@ Partial Public Class FormCounterParty
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Dim at class level declares a Private field, and each form instance starts it at zero.
+    ''' Page-change guard (SelectedPageChanging lets one change through while it is below 1): it starts
+    ''' at 1, so a Next whose page check fails on the first page stays there.
     ''' </summary>
-    Dim i As Integer = 0
+    Dim i As Integer = 1
     ''' <summary>
     ''' InitializeComponent must run first because the controls are created there. AddHandler on a
     ''' field that is still Nothing throws. ApplyUIText runs afterwards, so its values are not

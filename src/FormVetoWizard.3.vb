@@ -258,7 +258,10 @@ Partial Public Class FormVetoWizard
     ''' </summary>
     Private Sub WizardVetoControl_NextClick(sender As Object, e As WizardCommandButtonClickEventArgs) Handles WizardVetoControl.NextClick
         Try
+            ' The gate is read for the page as it stands now, not as the last Next left it.
+            If e.Page Is VetoPage Then VetoPage_PageValidating(VetoPage, Nothing)
             If bValidate = False Then
+                e.Handled = True
                 Exit Sub
             End If
             Select Case sVetoAction
@@ -399,12 +402,12 @@ Partial Public Class FormVetoWizard
             Select Case sVetoAction
                 Case "VetoCreate", "EditbyVeto"
                     ' In create and edit-by-veto, pgVetoSetting is never shown. Going forward
-                    ' jumps to the stock page, and going back jumps to the completion page.
+                    ' jumps to the completion page, and going back jumps to the stock page.
                     If e.Page.Name = "pgVetoSetting" Then
                         If e.Direction = Direction.Forward Then
-                            e.Page = PgVetoStock
-                        Else
                             e.Page = CompletionWizardPage
+                        Else
+                            e.Page = PgVetoStock
                         End If
                     End If
 

@@ -176,9 +176,8 @@ Public Class UCRCCashFlowProjection
             ' Implicit conversion: a value that is not numeric throws and goes to the exception
             ' policy.
             Dim iCycleID As Integer = cmbCycle.EditValue
-            ' The text, not EditValue, is sent, so the service filters on whatever the editor
-            ' shows.
-            Dim sFundCode As String = cmbFundCode.Text
+            ' The fund code (EditValue) is sent: the editor shows the chosen fund's name.
+            Dim sFundCode As String = cmbFundCode.EditValue
             Dim Adtdate As Date = dtSettleDate.DateTime
             If sFundCode = "" Then sFundCode = "%%"
             ' Replaces the table each time; the grid is rebound to the new one.

@@ -458,9 +458,9 @@ CloseWorkbook:
 
 
     Private Sub txtAmount_EditValueChanged(sender As Object, e As EventArgs) Handles txtAmount.EditValueChanged
-        ' The sign of the amount picks the label: 0 shows the neutral indicator, "1,250.00" shows
+        ' The sign of the amount picks the label: empty or 0 shows the neutral indicator, "1,250.00" shows
         ' inflow and "-1,250.00" shows outflow.
-        If txtAmount.Text = 0 Then
+        If txtAmount.Text = "" OrElse txtAmount.Text = 0 Then
             lblAmtIndicator.Text = strCashFlowIndicator
         ElseIf txtAmount.Text > 0 Then
             lblAmtIndicator.Text = strPositiveInflow

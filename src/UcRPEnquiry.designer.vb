@@ -97,7 +97,7 @@ Partial Class UcRPEnquiry
     Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
 
     Private labelLoading As New System.Windows.Forms.Label
-    Private DsQuery As System.Data.DataSet
+    Private DsQuery As New System.Data.DataSet
     Private filterString As String
     Private multiPStr As String
     Private MultiPForm As New System.Windows.Forms.Form

@@ -7,9 +7,9 @@
 ''' </summary>
 Public Module PortfolioStore
 
-    ''' <summary>The value as a filter: no value, "" or "ALL" matches any row.</summary>
+    ''' <summary>The value as a filter: no value, "", "ALL" or the wildcard "%%" matches any row.</summary>
     Public Function KeyOrAll(ByVal value As String) As Object
-        If String.IsNullOrEmpty(value) OrElse value.Trim() = "" OrElse value.Trim().Equals("ALL", StringComparison.OrdinalIgnoreCase) Then Return Nothing
+        If String.IsNullOrEmpty(value) OrElse value.Trim() = "" OrElse value.Trim().Equals("ALL", StringComparison.OrdinalIgnoreCase) OrElse value.Trim() = "%%" Then Return Nothing
         Return value
     End Function
 

@@ -108,6 +108,24 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ChangePasswordOpensTheSignedInUsersDialogWhichRefusesARestrictedPassword()
+        Dim main = StartMainWindow()
+        Dim userOfDialog As String = Nothing
+        RunMainWindow(main, Sub()
+                                WhenShown(Of FormUserChangePassword)(Sub(change)
+                                                                         userOfDialog = CStr(GetType(FormUserChangePassword).GetField("m_UserID", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(change))
+                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtCurrentPw").Text = "Admin@2026"
+                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtNewPass").Text = "Password@1"
+                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtNewPass2").Text = "Password@1"
+                                                                         Press(change, "BtnSave")
+                                                                     End Sub)
+                                main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Name = "BtnChangePassword").PerformClick()
+                            End Sub)
+        Assert.Equal("admin", userOfDialog)
+        Assert.Contains("Password Restricted", Messages)
+    End Sub
+
+    <Fact>
     Public Sub TheAllocationButtonsOfTheBrokerPagesOpenTheAllocationScreen()
         Dim main = StartMainWindow()
         Dim titles As New List(Of String)

@@ -206,4 +206,72 @@ Public Class ScreensOfPiece10Tests
                         End Sub)
         Assert.Empty(Messages)
     End Sub
+
+    ' Instruction (ribbon BtnRPInstruction): Cancel on an instruction already cancelled is refused;
+    ' on a pending one answered Yes the server marks it cancelled by the user and the list shows it.
+    <Fact>
+    Public Sub InstructionCancelMarksAPendingInstructionCancelled()
+        SignIn()
+        Dim id As String = "INS7" & Guid.NewGuid().ToString("N").Substring(0, 5)
+        AppServer.Store.Insert("FoAAAInstructionTrn", "qInstructionID", id, "qRepresentativeID", "admin", "qFundCode", "FUND01", "qTrnCode", "BS", "qStockCode", "1155", "qProductType", "EQT", "Status", "PENDING", "Created_User", "admin")
+        Dim myUc As New UCInstruction
+        Dim refused As String() = Nothing, shownStatus As String = Nothing
+        OpenTab(myUc, "Instruction", Sub()
+                                         Dim gv As GridView = View(myUc, "Grid_Data")
+                                         Dim ids = Enumerable.Range(0, gv.RowCount).Select(Function(i) CStr(gv.GetRowCellValue(i, "qInstructionID"))).ToList()
+                                         gv.FocusedRowHandle = ids.IndexOf("INSP10002")
+                                         Press(myUc, "btnCancel")
+                                         refused = Messages.ToArray()
+                                         gv = View(myUc, "Grid_Data")
+                                         gv.FocusedRowHandle = ids.IndexOf(id)
+                                         Answers.Enqueue(DialogResult.Yes)
+                                         Press(myUc, "btnCancel")
+                                         gv = View(myUc, "Grid_Data")
+                                         shownStatus = Enumerable.Range(0, gv.RowCount).Where(Function(i) CStr(gv.GetRowCellValue(i, "qInstructionID")) = id).Select(Function(i) CStr(gv.GetRowCellValue(i, "Status"))).Single()
+                                     End Sub)
+        Assert.Equal({Class_EN_US.Str_RecordAlreadyCancelled}, refused)
+        Assert.Contains(id & " - " & Class_EN_US.Str_InstructionCancelled, Messages)
+        Assert.Equal("CANCELLED", shownStatus)
+        Dim saved As DataRow = StoreRow("FoAAAInstructionTrn", "qInstructionID", id)
+        Assert.Equal("CANCELLED", CStr(saved("Status")))
+        Assert.Equal("admin", CStr(saved("Cancelled_User")))
+        Assert.Equal("Sent", CStr(saved("Email_Status")))
+    End Sub
+
+    ' PORTFOLIO > BlackOut Veto List Upload: the dialog shows the list's path from the settings;
+    ' Upload has the server import it, says so and closes.
+    <Fact>
+    Public Sub BlackOutUploadShowsThePathAndUploads()
+        SignIn()
+        Dim f As New FormBlackOutUpload
+        Dim shownPath As String = Nothing, closed As Boolean = False
+        OpenDialog(f, Sub()
+                          shownPath = Find(Of LabelControl)(f, "LblFundCode").Text
+                          Press(f, "BtnRun")
+                          closed = Not f.Visible
+                      End Sub)
+        Assert.Equal("/tmp/ObreRoBlackOut/MIDENO_Veto.xls", shownPath)
+        Assert.Equal({"Uploading Done!"}, Messages)
+        Assert.True(closed)
+    End Sub
+
+    ' PORTFOLIO > Update BPAM Bond Rating: without a business date the update is refused; with one
+    ' the server's import result is shown.
+    <Fact>
+    Public Sub BpamBondRatingAsksForADateThenImports()
+        SignIn()
+        Dim frm As New FormBPAMBondRating
+        Dim refused As String() = Nothing
+        OpenDialog(frm, Sub()
+                            Dim bizDate As DateEdit = Find(Of DateEdit)(frm, "DtBizDate")
+                            bizDate.EditValue = Nothing
+                            Press(frm, "BtnUpdBondRtg")
+                            refused = Messages.ToArray()
+                            Messages.Clear()
+                            bizDate.DateTime = New Date(2026, 11, 20)
+                            Press(frm, "BtnUpdBondRtg")
+                        End Sub)
+        Assert.Equal({"Please select a Business Date before updating."}, refused)
+        Assert.Equal({"Bond ratings imported for 20-Nov-2026."}, Messages)
+    End Sub
 End Class

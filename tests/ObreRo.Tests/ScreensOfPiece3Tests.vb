@@ -67,6 +67,331 @@ Public Class ScreensOfPiece3Tests
                                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub UserManagementDeletesAUserWithItsRoles()
+        SignIn()
+        Dim oUC As New UCUserList
+        Tab(oUC, "User Management", Sub()
+                                        Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                        Assert.Contains("admin", Column(grid._Grid, "U_ID"))
+                                        grid._GridView.FocusedRowHandle = Column(grid._Grid, "U_ID").IndexOf("leaver01")
+                                        Answers.Enqueue(DialogResult.Yes)
+                                        grid._ToolBar.Items("ToolStripButton4").PerformClick()
+                                        Assert.Contains("Delete Request leaver01?", Messages)
+                                        Assert.DoesNotContain("leaver01", Column(grid._Grid, "U_ID"))
+                                        Assert.Contains("admin", Column(grid._Grid, "U_ID"))
+                                        Assert.DoesNotContain(StoreRows("_User"), Function(r) Convert.ToString(r("U_ID")) = "leaver01")
+                                        Assert.DoesNotContain(StoreRows("_User_UserRole"), Function(r) Convert.ToString(r("U_ID")) = "leaver01")
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CdsBrokerListAddsALinkButNotAnEmptyOrADuplicateOne()
+        SignIn()
+        Dim oUC As New UCCDSBrokerList
+        Tab(oUC, "CDS Broker", Sub()
+                                   Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                   Assert.Contains("CDSACC01", Column(grid._Grid, "qCDSAcc"))
+                                   Assert.Contains("CDSACC02", Column(grid._Grid, "qCDSAcc"))
+                                   Dim closedAfterSave As Boolean = False
+                                   WhenShown(Of FormCDSBroker)(Sub(f)
+                                                                   ' Nothing chosen: the rules stop the save before it asks.
+                                                                   Press(f, "btnSave")
+                                                                   Assert.Empty(Messages)
+                                                                   Pick(f, "CMBCDSAcc", "CDSACC01")
+                                                                   Pick(f, "CMBCounterPartyCode", "CUST01")
+                                                                   Pick(f, "CMBFundCode", "FUND01")
+                                                                   Answers.Enqueue(DialogResult.Yes)
+                                                                   Press(f, "btnSave")
+                                                                   Assert.Contains("CDS Broker Exist", Messages)
+                                                                   Assert.True(f.Visible)
+                                                                   Pick(f, "CMBCDSAcc", "CDSACC03")
+                                                                   Pick(f, "CMBCounterPartyCode", "BRK01")
+                                                                   Pick(f, "CMBFundCode", "FUND03")
+                                                                   Answers.Enqueue(DialogResult.Yes)
+                                                                   Press(f, "btnSave")
+                                                                   Assert.Contains("New CDS Broker Added", Messages)
+                                                                   closedAfterSave = Not f.Visible
+                                                               End Sub)
+                                   grid._ToolBar.Items("BtnNew1").PerformClick()
+                                   Assert.True(closedAfterSave)
+                                   Assert.Contains("CDSACC03", Column(grid._Grid, "qCDSAcc"))
+                                   Assert.Contains(StoreRows("aaAAACDSBrokerSdf"), Function(r) Convert.ToString(r("qCDSAcc")) = "CDSACC03" AndAlso Convert.ToString(r("qCPCode")) = "BRK01" AndAlso Convert.ToString(r("qFundCode")) = "FUND03" AndAlso Convert.ToString(r("KeyInBy")) = "admin")
+                               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GlobalSettingSavesEditedSettingsOnlyWhenConfirmed()
+        SignIn()
+        Dim footer As String = "Footer " & DateTime.Now.Ticks
+        Dim f As New FormGlobalSetting()
+        OpenDialog(f, Sub()
+                          Dim method As LookUpEdit = Find(Of LookUpEdit)(f, "CtrlCostingMethod")
+                          Assert.Equal("WAC", Convert.ToString(method.EditValue))
+                          Assert.Equal("4", Find(Of TextEdit)(f, "CtrlPriceDecimalPlaces").Text)
+                          Find(Of TextEdit)(f, "CtrlReportFooterText").Text = footer
+                          Find(Of CheckEdit)(f, "CtrlAutoEmailReport").Checked = True
+                          method.EditValue = "FIFO"
+                          ' Not confirmed: nothing is saved and the window stays.
+                          Answers.Enqueue(DialogResult.No)
+                          Press(f, "BtnOK")
+                          Assert.True(f.Visible)
+                          Assert.Equal("WAC", Setting("CostingMethod"))
+                          Answers.Enqueue(DialogResult.Yes)
+                          Press(f, "BtnOK")
+                      End Sub)
+        Assert.Equal({MYLanguage.Str_AreYouSureSave, MYLanguage.Str_AreYouSureSave, MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
+        Assert.Equal(footer, Setting("ReportFooterText"))
+        Assert.Equal("FIFO", Setting("CostingMethod"))
+        Assert.True(CBool(Setting("AutoEmailReport")))
+        Assert.Equal("4", Setting("PriceDecimalPlaces"))
+    End Sub
+
+    <Fact>
+    Public Sub PortfolioFundListListsTheFundsAndRefusesToDeleteOne()
+        SignIn()
+        Dim oUC As New UCFundList
+        Tab(oUC, "Portfolio Fund SDF", Sub()
+                                           Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                           Assert.Contains("FUND01", Column(grid._Grid, "qFundCode"))
+                                           Assert.Contains("FUND02", Column(grid._Grid, "qFundCode"))
+                                           Dim count As Integer = Column(grid._Grid, "qFundCode").Count
+                                           grid._GridView.FocusedRowHandle = Column(grid._Grid, "qFundCode").IndexOf("FUND02")
+                                           grid._ToolBar.Items("ToolStripButton4").PerformClick()
+                                           Assert.Contains(MYLanguage.Str_RestrictDeleteFund, Messages)
+                                           grid._ToolBar.Items("ToolStripButton2").PerformClick()
+                                           Assert.Equal(count, Column(grid._Grid, "qFundCode").Count)
+                                           Assert.Contains(StoreRows("aaAAAFundSdf"), Function(r) Convert.ToString(r("qFundCode")) = "FUND02")
+                                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CompanyWizardAddsACompanyThatTheListShowsOnceItsPageIsFilled()
+        SignIn()
+        Dim companyID As String = "C" & (DateTime.Now.Ticks Mod 100000000).ToString()
+        Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), companyID & ".png")
+        Using bmp As New System.Drawing.Bitmap(4, 4)
+            bmp.Save(logo, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim oUC As New UCCompanyList
+        Tab(oUC, "Company", Sub()
+                                Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                Assert.Contains("FDR", Column(grid._Grid, "qCompanyID"))
+                                Dim refusedOn As String = Nothing, finishedOn As String = Nothing
+                                WhenShown(Of FormCompanyWizard)(Sub(f)
+                                                                    Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
+                                                                    WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                    ' Nothing entered: the page's rules keep it.
+                                                                    WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                    refusedOn = wizard.SelectedPage.Name
+                                                                    Find(Of TextEdit)(f, "txtCompanyID").Text = companyID
+                                                                    Find(Of TextEdit)(f, "txtCompanyCode").Text = companyID
+                                                                    Find(Of TextEdit)(f, "txtCompanyName").Text = "Test Company " & companyID
+                                                                    Find(Of TextEdit)(f, "txtRegisterNo").Text = "201901000123"
+                                                                    Find(Of TextEdit)(f, "txtBizType").Text = "Asset Management"
+                                                                    Pick(f, "CmbCountryID", "MY")
+                                                                    Dim logoEdit As ButtonEdit = Find(Of ButtonEdit)(f, "btnCompanyLogo")
+                                                                    ChooseFile(logo)
+                                                                    logoEdit.PerformClick(logoEdit.Properties.Buttons(0))
+                                                                    WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                    finishedOn = wizard.SelectedPage.Name
+                                                                    WizardButton(wizard, wizard.FinishText).PerformClick()
+                                                                End Sub)
+                                grid._ToolBar.Items("BtnNew1").PerformClick()
+                                Assert.Equal("CompanyMainPage", refusedOn)
+                                Assert.Equal("CompletionWizardPage", finishedOn)
+                                Assert.Contains(MYLanguage.Str_SuccessfullySaved, Messages)
+                                Assert.Contains(companyID, Column(grid._Grid, "qCompanyID"))
+                                Dim saved As DataRow = StoreRows("aaAAACompanySdf").Single(Function(r) Convert.ToString(r("qCompanyID")) = companyID)
+                                Assert.Equal("Test Company " & companyID, Convert.ToString(saved("CompanyName")))
+                                Assert.Equal("MY", Convert.ToString(saved("qCountryID")))
+                                ' The logo chosen is kept (the store holds binary columns as base64 text).
+                                Assert.Equal(Convert.ToBase64String(IO.File.ReadAllBytes(logo)), Convert.ToString(saved("CompanyLogo")))
+                            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BondImpairmentListsTheFundsHoldingAndImpairsItAtAPrice()
+        SignIn()
+        Dim oUC As New UCRBBondImpairment
+        Tab(oUC, "Bond Impairment Screen", Sub()
+                                               Dim bizDate As Date = Find(Of DateEdit)(oUC, "dtpImpairDate").DateTime
+                                               Find(Of LookUpEdit)(oUC, "cmbFundCode").EditValue = "FUND04"
+                                               Press(oUC, "btnEnquiry")
+                                               Dim grid As GridControl = Find(Of GridControl)(oUC, "gcBndImpairment")
+                                               Dim holdings As List(Of String) = Column(grid, "qMasterID")
+                                               Assert.Contains("BNDIMP0001", holdings)
+                                               Assert.DoesNotContain(Column(grid, "qFundCode"), Function(f) f <> "FUND04")
+                                               Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                               view.FocusedRowHandle = holdings.IndexOf("BNDIMP0001")
+                                               Dim titled As String = Nothing, stayed As Boolean = False, closed As Boolean = False
+                                               WhenShown(Of FormRBBndImpairment)(Sub(f)
+                                                                                     titled = Find(Of Label)(f, "LbSubTitle").Text
+                                                                                     Find(Of DateEdit)(f, "dtpImpairDate").DateTime = bizDate
+                                                                                     ' No price: refused.
+                                                                                     Press(f, "btnSaveImpair")
+                                                                                     stayed = f.Visible
+                                                                                     Find(Of CalcEdit)(f, "CalcPrice").EditValue = 82.5D
+                                                                                     Press(f, "btnSaveImpair")
+                                                                                     closed = Not f.Visible
+                                                                                 End Sub)
+                                               DoubleClickGrid(grid)
+                                               Assert.EndsWith("BNDIMP0001-FUND04-MGS2031", titled)
+                                               Assert.True(stayed)
+                                               Assert.True(closed)
+                                               Assert.Equal({MYLanguage.Str_InvalidPriceContent, MYLanguage.Str_BondImpairmentdone}, Messages.ToArray())
+                                               ' The list is asked again after the dialog.
+                                               Assert.Contains("BNDIMP0001", Column(grid, "qMasterID"))
+                                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AccountMovementListsTheFundsAccountsAndExportsThem()
+        SignIn()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "accmov-" & DateTime.Now.Ticks & ".xls")
+        Dim oUC As New UcRPAccountMov
+        Tab(oUC, "Account Movement", Sub()
+                                         ' No fund chosen: refused.
+                                         Press(oUC, "btnView")
+                                         Assert.Equal({MYLanguage.Str_SelectFund}, Messages.ToArray())
+                                         Pick(oUC, "cmbFundCode", "FUND03")
+                                         Dim endDate As DateEdit = Find(Of DateEdit)(oUC, "dtpEndDate")
+                                         Find(Of DateEdit)(oUC, "dtpStartdate").DateTime = endDate.DateTime.AddDays(1)
+                                         Press(oUC, "btnView")
+                                         Assert.Equal(2, Messages.Count)
+                                         Assert.StartsWith("Kindly setup the correct date", Messages(1))
+                                         Find(Of DateEdit)(oUC, "dtpStartdate").DateTime = endDate.DateTime.AddMonths(-1)
+                                         Press(oUC, "btnView")
+                                         Assert.Equal(2, Messages.Count)
+                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcAccMov")
+                                         Assert.Equal({"1100-100", "4100-200"}, Column(grid, "GLCode").OrderBy(Function(c) c).ToArray())
+                                         ChooseFile(file)
+                                         Press(oUC, "btnExport")
+                                     End Sub)
+        Dim cells As New List(Of String)
+        Using stream As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.Read)
+            Dim sheet As NPOI.SS.UserModel.ISheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0)
+            For r As Integer = sheet.FirstRowNum To sheet.LastRowNum
+                If sheet.GetRow(r) Is Nothing Then Continue For
+                cells.AddRange(sheet.GetRow(r).Cells.Select(Function(c) c.ToString()))
+            Next
+        End Using
+        Assert.Contains("1100-100", cells)
+        Assert.Contains("Dividend income", cells)
+        Assert.Contains("325000.00", cells)
+    End Sub
+
+    <Fact>
+    Public Sub FoUploadMapWizardMapsTheChosenFieldsOfASourceToColumns()
+        SignIn()
+        Dim f As New FormFOBatchUploadWizard
+        Dim trail As New List(Of String)
+        OpenDialog(f, Sub()
+                          Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          ' No source chosen: the page's rule keeps it.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Find(Of LookUpEdit)(f, "CmbSourceID").EditValue = "BRKFILE"
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          ' No field assigned yet: refused.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Dim fields As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(f, "GridControl1").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                          For Each field As String In {"TradeDate", "Price"}
+                              fields.FocusedRowHandle = Enumerable.Range(0, fields.RowCount).First(Function(h) Convert.ToString(fields.GetRowCellValue(h, "qFieldName")) = field)
+                              Press(f, "btnFieldAdd")
+                          Next
+                          ' The fields chosen leave the list of fields to choose.
+                          Assert.Equal(3, fields.RowCount)
+                          ' A field with no column: refused.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Dim chosen As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(f, "GridControl2").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                          chosen.SetRowCellValue(0, "ExcelColName", "C")
+                          chosen.SetRowCellValue(1, "ExcelColName", "D")
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          WizardButton(wizard, wizard.FinishText).PerformClick()
+                      End Sub)
+        Assert.Equal({"SourceID", "WizardPage1", "WizardPage1", "WizardPage1", "CompletionWizardPage1"}, trail.ToArray())
+        Assert.Equal({"Please assign Field(s) in order to Proceed.", "Please insert Attribute Value for  : TradeDate ", "Upload Map Changes Saved."}, Messages.ToArray())
+        Dim saved As DataRow() = StoreRows("FoAAAUploadMapSdf").Where(Function(r) Convert.ToString(r("qSourceID")) = "BRKFILE").ToArray()
+        Assert.Equal({"TradeDate=C", "Price=D"}, saved.Select(Function(r) r("qFieldName").ToString() & "=" & r("ExcelColName").ToString()).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ReportAttributeWizardGivesAFundAValueBesideTheFundsThatHaveOne()
+        SignIn()
+        Dim f As New FormReportAttributeWizard
+        Dim trail As New List(Of String), offered As New List(Of String)
+        OpenDialog(f, Sub()
+                          Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
+                          ' No attribute chosen: the page's rule keeps it.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Find(Of ComboBoxEdit)(f, "CmbRptAttributeCategory").SelectedIndex = 0
+                          Pick(f, "CmbReportAttribute", "RISKCLASS")
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Dim funds As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(f, "gcFundList").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                          offered.AddRange(Enumerable.Range(0, funds.RowCount).Select(Function(h) Convert.ToString(funds.GetRowCellValue(h, "qFundCode"))))
+                          funds.FocusedRowHandle = offered.IndexOf("FUND02")
+                          Press(f, "btnFundAdd")
+                          ' The fund added has no value yet: refused.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Dim chosen As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(f, "gcFundListSelected").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                          Dim added As Integer = Enumerable.Range(0, chosen.RowCount).First(Function(h) Convert.ToString(chosen.GetRowCellValue(h, "qFundCode")) = "FUND02")
+                          chosen.SetRowCellValue(added, "Value", "LOW")
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          WizardButton(wizard, wizard.FinishText).PerformClick()
+                      End Sub)
+        Assert.Equal({"RptAtt", "RptAttFund", "RptAttFund", "CompletionWizardPage"}, trail.ToArray())
+        ' A fund that has the attribute already is not offered again.
+        Assert.DoesNotContain("FUND01", offered)
+        Assert.Contains("FUND02", offered)
+        Assert.Equal({"Please insert Attribute Value for  : FUND02 ", "Report Attribute Changes Saved."}, Messages.ToArray())
+        Dim saved As String() = StoreRows("aaAAARptAttributeSdf").Where(Function(r) Convert.ToString(r("Attribute")) = "RISKCLASS").Select(Function(r) r("qRptAttGrp").ToString() & ":" & r("qFundCode").ToString() & "=" & r("Value").ToString()).OrderBy(Function(x) x).ToArray()
+        Assert.Equal({"FUND:FUND01=HIGH", "FUND:FUND02=LOW"}, saved)
+    End Sub
+
+    <Fact>
+    Public Sub CounterPartyWizardDuplicatesACounterPartyUnderANewCode()
+        SignIn()
+        Dim newCode As String = "DUP" & (DateTime.Now.Ticks Mod 1000000).ToString()
+        Dim f As New FormCounterParty()
+        Dim trail As New List(Of String)
+        OpenDialog(f, Sub()
+                          Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "Wizard")
+                          Find(Of RadioGroup)(f, "RadioGrpMode").SelectedIndex = 2
+                          Find(Of RadioGroup)(f, "RadioGrpStep1").SelectedIndex = 6
+                          ' No counterparty chosen to copy: the page's rule keeps it.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Pick(f, "CmbCPCode", "BRK07")
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          ' No new code or name: refused.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Find(Of TextEdit)(f, "TxtDupNewCode").Text = newCode
+                          Find(Of TextEdit)(f, "TxtDupNewName").Text = "Kappa Securities (Labuan)"
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          WizardButton(wizard, wizard.FinishText).PerformClick()
+                      End Sub)
+        Assert.Equal({"PageCounterPartyType", "PageDuplicate", "PageDuplicate", "CompletionWizardPage1"}, trail.ToArray())
+        Dim copy As DataRow = StoreRows("aaAAACounterPartySdf").Single(Function(r) Convert.ToString(r("qCPCode")) = newCode)
+        Assert.Equal("Kappa Securities (Labuan)", Convert.ToString(copy("CPName")))
+        ' The rest is copied from the counterparty chosen.
+        Assert.Equal("KAPPMYKL", Convert.ToString(copy("SwiftCode")))
+        Assert.Equal("Tan Ah Kow", Convert.ToString(copy("CPContactPerson")))
+        Assert.Equal("admin", Convert.ToString(copy("KeyInBy")))
+    End Sub
+
     ' ---- Transactions ----
 
     <Fact>
@@ -92,6 +417,115 @@ Public Class ScreensOfPiece3Tests
                                                      Assert.Equal(0D, CDec(Find(Of CalcEdit)(oUC, "CalcCFCostPrice").EditValue))
                                                      Assert.Equal(0D, CDec(Find(Of CalcEdit)(oUC, "CalcNet").EditValue))
                                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TenantSdfAddsANewCounterPartyOfTheTypeChosen()
+        SignIn()
+        Dim code As String = "TEN" & (DateTime.Now.Ticks Mod 1000000).ToString()
+        Dim f As New FormCounterParty
+        Dim trail As New List(Of String)
+        OpenDialog(f, Sub()
+                          Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "Wizard")
+                          Find(Of RadioGroup)(f, "RadioGrpMode").SelectedIndex = 0
+                          Find(Of RadioGroup)(f, "RadioGrpStep1").SelectedIndex = 3
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          ' No code or name: the page's rules keep it.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Find(Of TextEdit)(f, "TxtCPCode").Text = code
+                          Find(Of TextEdit)(f, "TxtCPName").Text = "Harbour Trustees Berhad"
+                          Find(Of TextEdit)(f, "TxtContactPerson").Text = "Lim Mei Ling"
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Find(Of TextEdit)(f, "TxtEmail").Text = "office@harbourtrustees.example"
+                          ' A custodian or trustee has no cash or fund house page.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          WizardButton(wizard, wizard.FinishText).PerformClick()
+                      End Sub)
+        Assert.Equal({"PageBasicInformation", "PageBasicInformation", "PageContactDetail", "CompletionWizardPage1"}, trail.ToArray())
+        Assert.Contains(MYLanguage.Str_CPChangesSaveSuccessfully, Messages)
+        Dim saved As DataRow = StoreRows("aaAAACounterPartySdf").Single(Function(r) Convert.ToString(r("qCPCode")) = code)
+        Assert.Equal("Harbour Trustees Berhad", Convert.ToString(saved("CPName")))
+        Assert.Equal("4", Convert.ToString(saved("qCPType")))
+        Assert.Equal("N/A", Convert.ToString(saved("qCPGroup")))
+        Assert.Equal("Lim Mei Ling", Convert.ToString(saved("CPContactPerson")))
+        Assert.Equal("office@harbourtrustees.example", Convert.ToString(saved("CPEmail")))
+        Assert.Equal("admin", Convert.ToString(saved("KeyInBy")))
+    End Sub
+
+    <Fact>
+    Public Sub VetoWizardCreatesAVetoForTheFundsAndStocksChosen()
+        SignIn()
+        Dim f As New FormVetoWizard
+        f.init()
+        Dim trail As New List(Of String)
+        OpenDialog(f, Sub()
+                          Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardVetoControl")
+                          ' No mode chosen: the page keeps it.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Find(Of ComboBoxEdit)(f, "CmbVetoMode").SelectedIndex = 0
+                          ' No veto chosen: the page's rule keeps it.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Dim veto As LookUpEdit = Find(Of LookUpEdit)(f, "CmbVetoStp2")
+                          TypeInto(veto, "TOB")
+                          veto.EditValue = "No tobacco producers"
+                          Assert.Equal("TOBACCO", veto.Text)
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Assert.Equal("PgVetoFund", wizard.SelectedPage.Name)
+                          For Each fund As String In {"FUND01", "FUND03"}
+                              FocusRow(f, "gcFundList", "qFundCode", fund)
+                              Press(f, "btnVetoFundAdd")
+                          Next
+                          ' The funds chosen leave the list to choose from.
+                          Assert.DoesNotContain("FUND01", Cells(f, "gcFundList", "qFundCode"))
+                          Assert.Contains("FUND02", Cells(f, "gcFundList", "qFundCode"))
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          FocusRow(f, "gcStockList", "qStockCode", "1155")
+                          Press(f, "btnVetoStockAdd")
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          WizardButton(wizard, wizard.FinishText).PerformClick()
+                      End Sub)
+        Assert.Equal({"VetoPage", "VetoPage", "PgVetoFund", "PgVetoStock", "CompletionWizardPage"}, trail.ToArray())
+        Assert.Contains(MYLanguage.Str_VetoSavedSuccess, Messages)
+        Assert.Equal({"FUND01", "FUND03"}, StoreRows("_VetoFund").Where(Function(r) Convert.ToString(r("VF_Veto")) = "TOBACCO").Select(Function(r) Convert.ToString(r("VF_FundCode"))).OrderBy(Function(c) c).ToArray())
+        Dim stock As DataRow = StoreRows("_VetoStock").Single(Function(r) Convert.ToString(r("VS_Veto")) = "TOBACCO")
+        Assert.Equal("1155", Convert.ToString(stock("VS_StockCode")))
+        Assert.Equal("admin", Convert.ToString(stock("KeyInBy")))
+    End Sub
+
+    <Fact>
+    Public Sub LimitWizardListsAFundsLimitsAndDeletesOneConfirmed()
+        SignIn()
+        Dim f As New FormLimitWizard()
+        Dim trail As New List(Of String), listed As New List(Of String)
+        OpenDialog(f, Sub()
+                          Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
+                          Find(Of RadioGroup)(f, "RadioGrpStep1").SelectedIndex = 0
+                          ' No fund chosen: the page's rule keeps it.
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          Pick(f, "CmbStep2", "FUND05")
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
+                          listed.AddRange(Cells(f, "GridLimitFund", "LimitType"))
+                          Assert.Equal("All", Cells(f, "GridLimitFund", "LimitClassDesc")(listed.IndexOf("DERIVATIVE")))
+                          FocusRow(f, "GridLimitFund", "LimitType", "DERIVATIVE")
+                          Answers.Enqueue(DialogResult.Yes)
+                          Find(Of ToolStrip)(f, "ToolStripLimitFund").Items("BtnLFDelete").PerformClick()
+                          Assert.Equal({"PROPERTY"}, Cells(f, "GridLimitFund", "LimitType").ToArray())
+                      End Sub)
+        Assert.Equal({"PageLimitWizard", "PageLimitFund"}, trail.ToArray())
+        Assert.Equal({"DERIVATIVE", "PROPERTY"}, listed.OrderBy(Function(t) t).ToArray())
+        Assert.Equal({MYLanguage.Str_DeleteRequest & "DERIVATIVE?", MYLanguage.Str_SuccessfullyDeleted}, Messages.ToArray())
+        Assert.Equal({"PROPERTY"}, StoreRows("_Limit_FundLimitType").Where(Function(r) Convert.ToString(r("qFundCode")) = "FUND05").Select(Function(r) Convert.ToString(r("LimitType"))).ToArray())
     End Sub
 
     ' ---- Helpers ----
@@ -144,6 +578,44 @@ Public Class ScreensOfPiece3Tests
 
     Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
+    End Function
+
+    ''' <summary>The wizard's command button that shows the given text.</summary>
+    Private Shared Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button
+        Dim found As Button = AllControls(wizard).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text = text)
+        Assert.True(found IsNot Nothing, "no button " & text & " on page " & wizard.SelectedPage.Name & " (messages: " & String.Join(" | ", Messages) & ")")
+        Return found
+    End Function
+
+    ''' <summary>Double-clicks the grid's rows as the user would.</summary>
+    Private Shared Sub DoubleClickGrid(ByVal grid As GridControl)
+        Dim rows As Control = CType(GetType(GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types text into a look-up's box and presses Enter (text not in its list is offered to the screen).</summary>
+    Private Shared Sub TypeInto(ByVal combo As LookUpEdit, ByVal text As String)
+        Dim box As ComboBox = AllControls(combo).OfType(Of ComboBox)().First()
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ''' <summary>The values of a column of the rows a grid shows.</summary>
+    Private Shared Function Cells(ByVal root As Control, ByVal gridName As String, ByVal column As String) As List(Of String)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(root, gridName).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Return Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, column))).ToList()
+    End Function
+
+    ''' <summary>Focuses the grid's row showing that value, as a click on it does.</summary>
+    Private Shared Sub FocusRow(ByVal root As Control, ByVal gridName As String, ByVal column As String, ByVal value As String)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(root, gridName).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim handle As Integer = Cells(root, gridName, column).IndexOf(value)
+        Assert.True(handle >= 0, value & " not listed in " & gridName & ": " & String.Join(",", Cells(root, gridName, column)) & " (messages: " & String.Join(" | ", Messages) & ")")
+        view.FocusedRowHandle = handle
+    End Sub
+
+    Private Shared Function Setting(ByVal name As String) As String
+        Return Convert.ToString(StoreRows("_Setting").Single(Function(r) Convert.ToString(r("S_Name")) = name)("S_Value"))
     End Function
 
     Private Shared Function StoreRows(ByVal table As String) As DataRow()

@@ -195,4 +195,389 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal(newPrice, CDec(saved("Price")))
         Assert.Equal("admin", CStr(saved("KeyInBy")))
     End Sub
+
+    <Fact>
+    Public Sub CurrencyPairIsAddedListedAndDeleted()
+        SignIn()
+        Dim screen As New UCCurrencyPairList
+        OpenTab(screen, "Currency Pair", Sub()
+                                             Dim grid As GridView = screen.GridUC1._GridView
+                                             Assert.True(FindRow(grid, "qCurrencyPair", "EUR/USD") >= 0)
+                                             ' The same currency on both sides is refused as it is picked.
+                                             WhenShown(Of FormCurrencyPairSdf)(Sub(f)
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbBaseCurrency").SetMyValue("USD")
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbQuoteCurrency").SetMyValue("USD")
+                                                                                   Assert.Equal("", Find(Of LabelControl)(f, "lblCurrencyPair").Text)
+                                                                               End Sub)
+                                             screen.GridUC1.BtnNew1.PerformClick()
+                                             Assert.Contains(Class_EN_US.Str_CurrPairValidation, Messages)
+                                             ' An existing pair is refused on save.
+                                             Messages.Clear()
+                                             WhenShown(Of FormCurrencyPairSdf)(Sub(f)
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbBaseCurrency").SetMyValue("EUR")
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbQuoteCurrency").SetMyValue("USD")
+                                                                                   Press(f, "btnSave")
+                                                                                   Assert.True(f.Visible)
+                                                                               End Sub)
+                                             screen.GridUC1.BtnNew1.PerformClick()
+                                             Assert.Single(Messages)
+                                             Assert.DoesNotContain(Class_EN_US.Str_RecordSaved, Messages)
+                                             ' A new pair is saved and listed.
+                                             Messages.Clear()
+                                             WhenShown(Of FormCurrencyPairSdf)(Sub(f)
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbBaseCurrency").SetMyValue("SGD")
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbQuoteCurrency").SetMyValue("USD")
+                                                                                   Find(Of TextEdit)(f, "txtDescription").Text = "Singapore Dollar / US Dollar"
+                                                                                   Press(f, "btnSave")
+                                                                               End Sub)
+                                             screen.GridUC1.BtnNew1.PerformClick()
+                                             Assert.Contains(Class_EN_US.Str_RecordSaved, Messages)
+                                             Dim row As Integer = FindRow(grid, "qCurrencyPair", "SGD/USD")
+                                             Assert.Equal("Singapore Dollar / US Dollar", CStr(grid.GetRowCellValue(row, "CurrencyName")))
+                                             ' and deleted again.
+                                             grid.FocusedRowHandle = row
+                                             AnsweringYes(Sub() screen.GridUC1.ToolStripButton4.PerformClick())
+                                             Assert.Contains(Class_EN_US.Str_SuccessfullyDeleted, Messages)
+                                             Assert.Equal(-1, FindRow(grid, "qCurrencyPair", "SGD/USD"))
+                                         End Sub)
+        Assert.Empty(AppServer.Store.Table("aaAAACurrencyPairSdf").Select("qCurrencyPair = 'SGD/USD'"))
+    End Sub
+
+    <Fact>
+    Public Sub IssuerIsChangedInItsDialogAndADuplicateCodeRefused()
+        SignIn()
+        Dim screen As New UCIssuerList
+        OpenTab(screen, "Issuer List", Sub()
+                                           Dim grid As GridView = screen.GridUC1._GridView
+                                           grid.FocusedRowHandle = FindRow(grid, "qIssuerCode", "ISS02")
+                                           WhenShown(Of FormIssuerGroupCode)(Sub(f)
+                                                                                 Assert.Equal("Tenaga Nasional Berhad", CStr(Find(Of TextEdit)(f, "txtIssuerName").EditValue))
+                                                                                 Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbIssuerGroupCode").SetMyValue("UTIL")
+                                                                                 Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbRating").SetMyValue("RAM")
+                                                                                 Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbRank").SetMyValue("AA1")
+                                                                                 Find(Of CalcEdit)(f, "calShareholdersFund").EditValue = 2500000D
+                                                                                 PressAnsweringYes(f, "BtnOK")
+                                                                             End Sub)
+                                           screen.GridUC1.ToolStripButton3.PerformClick()
+                                           Assert.Contains("Issuer's Changes Saved.", Messages)
+                                           Dim row As Integer = FindRow(grid, "qIssuerCode", "ISS02")
+                                           Assert.Equal("RAM", CStr(grid.GetRowCellValue(row, "Rating")))
+                                           Assert.Equal("UTIL", CStr(grid.GetRowCellValue(row, "qIssuerGrpCode")))
+                                           ' A new issuer under a code already taken is refused.
+                                           Messages.Clear()
+                                           WhenShown(Of FormIssuerGroupCode)(Sub(f)
+                                                                                 Find(Of TextEdit)(f, "txtIssuerCode").EditValue = "ISS01"
+                                                                                 Find(Of TextEdit)(f, "txtIssuerName").EditValue = "Another Government"
+                                                                                 Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbIssuerGroupCode").SetMyValue("GOV")
+                                                                                 Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbRating").SetMyValue("RAM")
+                                                                                 Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbRank").SetMyValue("AAA")
+                                                                                 Find(Of CalcEdit)(f, "calShareholdersFund").EditValue = 1D
+                                                                                 PressAnsweringYes(f, "BtnOK")
+                                                                             End Sub)
+                                           screen.GridUC1.BtnNew1.PerformClick()
+                                           Assert.Contains("Issuer Already Exist in the System.", Messages)
+                                           Assert.Equal("Government of Malaysia", CStr(grid.GetRowCellValue(FindRow(grid, "qIssuerCode", "ISS01"), "IssuerName")))
+                                       End Sub)
+        Dim saved As DataRow = AppServer.Store.Table("aaAAAIssuerSdf").Select("qIssuerCode = 'ISS02'").Single()
+        Assert.Equal(2500000D, CDec(saved("ShareholdersFund")))
+        Assert.Equal("admin", CStr(saved("KeyInBy")))
+    End Sub
+
+    <Fact>
+    Public Sub PriceUploadSourceIsAddedListedAndADuplicateRefused()
+        SignIn()
+        Dim screen As New UCPriceUploadList
+        Dim fill = Sub(f As FormPriceUpload)
+                       Find(Of TextEdit)(f, "txtFunctionName").EditValue = "Bursa Closing Prices"
+                       Find(Of TextEdit)(f, "txtPath").EditValue = "/data/prices/bursa.csv"
+                       Find(Of ComboBoxEdit)(f, "cmbCycle").SelectedIndex = 1
+                       Find(Of ComboBoxEdit)(f, "cmbProcess").SelectedIndex = 2
+                       Find(Of ComboBoxEdit)(f, "cmbSequence").SelectedIndex = 3
+                       Find(Of ComboBoxEdit)(f, "cmbUseFlag").SelectedIndex = 1
+                       Find(Of ComboBoxEdit)(f, "cmbActive").SelectedIndex = 0
+                       PressAnsweringYes(f, "btnSave")
+                   End Sub
+        OpenTab(screen, "Price Upload Source", Sub()
+                                                   Dim grid As GridView = screen.GridUC1._GridView
+                                                   Assert.Equal(2, grid.RowCount)
+                                                   WhenShown(Of FormPriceUpload)(fill)
+                                                   screen.GridUC1.BtnNew1.PerformClick()
+                                                   Assert.Contains(Class_EN_US.Str_NewPriceUploadSourceAdded, Messages)
+                                                   Dim row As Integer = FindRow(grid, "qFunctionName", "Bursa Closing Prices")
+                                                   Assert.Equal("/data/prices/bursa.csv", CStr(grid.GetRowCellValue(row, "Path")))
+                                                   Assert.Equal(3, CInt(grid.GetRowCellValue(row, "Sequence")))
+                                                   ' The same function, path, cycle and process again is refused.
+                                                   Messages.Clear()
+                                                   WhenShown(Of FormPriceUpload)(fill)
+                                                   screen.GridUC1.BtnNew1.PerformClick()
+                                                   Assert.Contains(Class_EN_US.Str_PriceUploadSourceAlreadyExistIntheSystem, Messages)
+                                                   Assert.Equal(3, grid.RowCount)
+                                               End Sub)
+        Assert.Single(AppServer.Store.Table("aaAAAPriceUploadSdf").Select("qFunctionName = 'Bursa Closing Prices'"))
+    End Sub
+
+    <Fact>
+    Public Sub StockCodeIsChangedWithItsNameAndPricesFollowingIt()
+        SignIn()
+        Dim screen As New UCRPEditStockCode
+        OpenTab(screen, "Edit Stock Code", Sub()
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(screen, "cmbStockCode").SetMyValue("4707")
+                                               Assert.Equal("Nestle Malaysia Berhad", Find(Of TextEdit)(screen, "txtStockName").Text)
+                                               Assert.Equal("EQT", Find(Of TextEdit)(screen, "txtProductType").Text)
+                                               Assert.Equal("admin", Find(Of TextEdit)(screen, "txtUpdateBy").Text)
+                                               Press(screen, "BtnEdit")
+                                               Assert.Equal("4707", Find(Of TextEdit)(screen, "txtOriginalStockCode").Text)
+                                               Find(Of TextEdit)(screen, "txtStockCode").Text = "4707N"
+                                               ' A blank name is refused before anything is asked of the server.
+                                               Find(Of TextEdit)(screen, "txtStockName").Text = " "
+                                               Press(screen, "BtnSave")
+                                               Assert.Equal(New String() {Class_EN_US.Str_ValidationFail}, Messages.ToArray())
+                                               Messages.Clear()
+                                               Find(Of TextEdit)(screen, "txtStockName").Text = "Nestle (Malaysia) Berhad"
+                                               Press(screen, "BtnSave")
+                                               Assert.Equal(New String() {Class_EN_US.Str_PatienceWaitToProcess, Class_EN_US.Str_StockCodeChanged}, Messages.ToArray())
+                                               ' The screen starts over for the next stock.
+                                               Assert.Equal("", Find(Of TextEdit)(screen, "txtStockName").Text)
+                                           End Sub)
+        Assert.Empty(AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '4707'"))
+        Dim renamed As DataRow = AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '4707N'").Single()
+        Assert.Equal("Nestle (Malaysia) Berhad", CStr(renamed("StockName")))
+        Assert.Equal("Food and beverage maker", CStr(renamed("Description")))
+        Assert.Single(AppServer.Store.Table("aaAAAPriceSdf").Select("qStockCode = '4707N'"))
+    End Sub
+
+    <Fact>
+    Public Sub BankAccountNumberIsChangedKeepingItsDetails()
+        SignIn()
+        Dim screen As New UcRPModifyBankAccNo
+        OpenTab(screen, "Modify Bank Account No.", Sub()
+                                                       Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CMBBankAccNo").SetMyValue("BANKAC09")
+                                                       Assert.Equal("CUST01", Find(Of TextEdit)(screen, "txtCounterParty").Text)
+                                                       Assert.Equal("110209", Find(Of TextEdit)(screen, "txtBankGLCode").Text)
+                                                       Press(screen, "btnEdit")
+                                                       ' A new number left blank, then one another account holds, are refused.
+                                                       Press(screen, "btnSave")
+                                                       Assert.Equal(New String() {"New Bank Account field cannot be blank"}, Messages.ToArray())
+                                                       Messages.Clear()
+                                                       Find(Of TextEdit)(screen, "txtBankAccNo").EditValue = "BANKAC02"
+                                                       Press(screen, "btnSave")
+                                                       Assert.Equal(New String() {"Bank account number entered already exists"}, Messages.ToArray())
+                                                       Messages.Clear()
+                                                       Find(Of TextEdit)(screen, "txtBankAccNo").EditValue = "BANKAC19"
+                                                       Press(screen, "btnSave")
+                                                       Assert.Equal(New String() {"Bank Account Number Changes Saved."}, Messages.ToArray())
+                                                       Assert.Equal("", Find(Of TextEdit)(screen, "txtCounterParty").Text)
+                                                   End Sub)
+        Dim saved As DataRow = AppServer.Store.Table("aaAAABankAccountSdfSql").Select("qBankAccNo = 'BANKAC19'").Single()
+        Assert.Equal("Trust Account Nine", CStr(saved("BankAccName")))
+        Assert.Equal("110209", CStr(saved("BankGL")))
+        Assert.Equal("FUND01", CStr(saved("PaymentEntity")))
+    End Sub
+
+    <Fact>
+    Public Sub OrderGroupPickedFromTheListIsCancelledWithItsRemark()
+        SignIn()
+        Dim screen As New UcRSCancelOrder
+        OpenTab(screen, "Cancel Order", Sub()
+                                            ' Picking the stock opens its order list; the group double-clicked there is loaded.
+                                            WhenShown(Of FormRadarStockOrderList)(Sub(list)
+                                                                                      Dim orders As GridView = View(list, "GridOrderList")
+                                                                                      Assert.Equal(2, orders.RowCount)
+                                                                                      orders.FocusedRowHandle = FindRow(orders, "qFundCode", "FUND02")
+                                                                                      DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList"))
+                                                                                  End Sub)
+                                            Find(Of LookUpEdit)(screen, "CmbStock").EditValue = "6888"
+                                            Assert.Equal("25,000.00", Find(Of TextEdit)(screen, "TxtTotalOrder").Text)
+                                            Assert.Equal(1, Find(Of ComboBoxEdit)(screen, "CmbTranType").SelectedIndex)
+                                            Assert.Equal("BRK01", Find(Of TextEdit)(screen, "TxtCP").Text)
+                                            Dim grid As GridView = View(screen, "GridCancelOrder")
+                                            Assert.Equal(2, grid.RowCount)
+                                            Assert.Equal(Class_EN_US.Str_PendingAllocation, CStr(grid.GetRowCellValue(0, "Status")))
+                                            ' Declining the question leaves the orders as they were.
+                                            Answers.Enqueue(DialogResult.No)
+                                            Press(screen, "BtnCancel")
+                                            Assert.Empty(AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = 'GRP00006888' AND Uploaded = 'C'"))
+                                            Find(Of MemoEdit)(screen, "MemoRemark").Text = "Client withdrew the sale"
+                                            PressAnsweringYes(screen, "BtnCancel")
+                                            Assert.Contains(Class_EN_US.Str_OrderCancelled, Messages)
+                                            Assert.Equal(0, grid.RowCount)
+                                        End Sub)
+        Dim cancelled As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = 'GRP00006888'")
+        Assert.Equal(2, cancelled.Length)
+        Assert.All(cancelled, Sub(r)
+                                  Assert.Equal("C", CStr(r("Uploaded")))
+                                  Assert.Equal("Client withdrew the sale", CStr(r("Remark")))
+                              End Sub)
+        Assert.Equal("PC", CStr(cancelled.Single(Function(r) CStr(r("qFundCode")) = "FUND01")("OmgeoFlag")))
+    End Sub
+
+    ''' <summary>Double-clicks the grid's rows as the user would.</summary>
+    Private Shared Sub DoubleClickGrid(ByVal grid As GridControl)
+        Dim rows As Control = CType(GetType(GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub BrokerViewListsAStocksHoldingsAndWorksOutTheVarianceToTheCdsBalance()
+        SignIn()
+        Dim screen As New UcRSBrokerView
+        OpenTab(screen, "Broker View", Sub()
+                                           Dim stock As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode")
+                                           stock.SetMyValue("5347")
+                                           GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(stock, {EventArgs.Empty})
+                                           Assert.Equal("Tenaga Nasional Berhad", Find(Of Control)(screen, "LblStockName").Text)
+                                           Dim grid As GridView = View(screen, "GridBrokerView")
+                                           Assert.Equal(2, grid.RowCount)
+                                           Dim fund1 As Integer = FindRow(grid, "qFundCode", "FUND01")
+                                           Assert.Equal("False", CStr(grid.GetRowCellValue(fund1, "Checking")))
+                                           ' A CDS balance short of the holding leaves a variance; a matching one clears it.
+                                           grid.SetRowCellValue(fund1, "AsPerCDS", 950.0)
+                                           fund1 = FindRow(grid, "qFundCode", "FUND01")
+                                           Assert.Equal(50.0, CDbl(grid.GetRowCellValue(fund1, "Variances")))
+                                           Assert.Equal("False", CStr(grid.GetRowCellValue(fund1, "Checking")))
+                                           Dim fund2 As Integer = FindRow(grid, "qFundCode", "FUND02")
+                                           grid.SetRowCellValue(fund2, "AsPerCDS", 2500.0)
+                                           fund2 = FindRow(grid, "qFundCode", "FUND02")
+                                           Assert.Equal(0.0, CDbl(grid.GetRowCellValue(fund2, "Variances")))
+                                           Assert.Equal("True", CStr(grid.GetRowCellValue(fund2, "Checking")))
+                                       End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub BenchmarkCurveOfADayIsListedChangedAndSavedForItsBenchmarkOnly()
+        SignIn()
+        Dim screen As New UCRPBenchmarkRateEntry
+        OpenTab(screen, "Bench Mark Rate Processing", Sub()
+                                                          Dim grid As GridView = View(screen, "grdRate")
+                                                          Find(Of DateEdit)(screen, "dtpDate").DateTime = New Date(2026, 3, 2)
+                                                          Find(Of RadioGroup)(screen, "RadioBenchMark").EditValue = "KLB"
+                                                          Press(screen, "btnSearch")
+                                                          Assert.Equal(New String() {Class_EN_US.Str_ConfirmSave, Class_EN_US.Str_Done}, Messages.ToArray())
+                                                          Assert.Equal(2, grid.RowCount)
+                                                          Assert.Equal("3.25", CStr(grid.GetRowCellValue(FindRow(grid, "t", "3M"), "Bid")))
+                                                          ' The 3-month bid is changed and the 1-month tenor deleted (the Delete key's work).
+                                                          grid.SetRowCellValue(FindRow(grid, "t", "3M"), "Bid", "3.28")
+                                                          grid.FocusedRowHandle = FindRow(grid, "t", "1M")
+                                                          grid.SelectRow(grid.FocusedRowHandle)
+                                                          grid.DeleteSelectedRows()
+                                                          Messages.Clear()
+                                                          PressAnsweringYes(screen, "btnSave")
+                                                          Assert.Contains(Class_EN_US.Str_Done, Messages)
+                                                          ' Searched again, the saved curve comes back.
+                                                          Press(screen, "btnCancel")
+                                                          Assert.Equal(0, grid.RowCount)
+                                                          Find(Of DateEdit)(screen, "dtpDate").DateTime = New Date(2026, 3, 2)
+                                                          Press(screen, "btnSearch")
+                                                          Assert.Equal(1, grid.RowCount)
+                                                          Assert.Equal("3.28", CStr(grid.GetRowCellValue(0, "Bid")))
+                                                          Assert.Equal("3.45", CStr(grid.GetRowCellValue(0, "Offer")))
+                                                      End Sub)
+        ' The other benchmark's curve of that day is kept.
+        Assert.Single(AppServer.Store.Table("aaAAARateBenchmarkSdf").Select("qBenchmarkCode = 'LIB'").Where(Function(r) CDate(r("qDate")) = New Date(2026, 3, 2)))
+    End Sub
+
+    <Fact>
+    Public Sub EquityStockViewSumsTheFundsHoldingsAndOpenOrdersOfAStock()
+        SignIn()
+        Dim screen As New UcRPStockView
+        screen.Set_ProductType("EQT")
+        OpenTab(screen, "Equity-Stock View", Sub()
+                                                 Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("6888")
+                                                 Assert.Equal("MYR - Axiata Group Berhad", Find(Of Control)(screen, "TxtStockName").Text)
+                                                 Dim grid As GridView = View(screen, "GridFund")
+                                                 ' The fund's holding and the two sale orders (negative units at the order price).
+                                                 Assert.Equal(3, grid.RowCount)
+                                                 Assert.Equal("25,000.00", Find(Of LabelControl)(screen, "LblUnits").Text)
+                                                 Assert.Equal("107,500.00", Find(Of LabelControl)(screen, "LblMV").Text)
+                                                 Dim holding As Integer = FindRow(grid, "qFundCode", "FUND03")
+                                                 Assert.Equal(2.63, CDbl(grid.GetRowCellValue(holding, "MVP")))
+                                                 Assert.Equal(5.0, CDbl(grid.GetRowCellValue(holding, "UnGnLP")))
+                                                 Dim sale As Integer = FindRow(grid, "qFundCode", "FUND01")
+                                                 Assert.Equal(-15000.0, CDbl(grid.GetRowCellValue(sale, "UnitFaceValue")))
+                                                 Assert.Equal(-0.12, CDbl(grid.GetRowCellValue(sale, "MVP")))
+                                             End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub BondStockViewSumsTheFundsHoldingsAndOpenPositionsOfABond()
+        SignIn()
+        Dim screen As New UcRPStockView
+        screen.Set_ProductType("BND")
+        OpenTab(screen, "Bond-Stock View", Sub()
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("GII2031")
+                                               Dim grid As GridView = View(screen, "GridFund")
+                                               Assert.Equal(2, grid.RowCount)
+                                               Assert.Equal("1,500,000.00", Find(Of LabelControl)(screen, "LblUnits").Text)
+                                               Assert.Equal("1,515,000.00", Find(Of LabelControl)(screen, "LblMV").Text)
+                                               Dim holding As Integer = FindRow(grid, "qFundCode", "FUND02")
+                                               Assert.Equal(5.1, CDbl(grid.GetRowCellValue(holding, "MVP")))
+                                               Assert.Equal(2.0, CDbl(grid.GetRowCellValue(holding, "UnGnLP")))
+                                               ' The open position is valued at its cost, so it shows no gain.
+                                               Dim position As Integer = FindRow(grid, "qFundCode", "FUND01")
+                                               Assert.Equal(0.99, CDbl(grid.GetRowCellValue(position, "MVP")))
+                                               Assert.Equal(0.0, CDbl(grid.GetRowCellValue(position, "UnGnLP")))
+                                               Assert.Equal(1200.5D, CDec(grid.GetRowCellValue(position, "AccruedInterest")))
+                                           End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    ''' <summary>Opens the look-up's full list (its "..." button) and picks the row with that key.</summary>
+    Private Shared Sub PickFromList(ByVal combo As LookUpEdit, ByVal key As Object)
+        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
+        combo.ClosePopup()
+        combo.EditValue = key
+    End Sub
+
+    <Fact>
+    Public Sub GLCodeIsAddedUnderItsCategoryAndItsDetailsComeBackForEditing()
+        SignIn()
+        ' A code of its own under category 6, so a rerun adds a new one again.
+        Dim code As String = "69" & (Environment.TickCount Mod 10000).ToString("0000")
+        Dim screen As New UcRPGLChartSdf
+        OpenTab(screen, "General GL Chart", Sub()
+                                                Dim combo = Function(name As String) Find(Of FendarenControls.FendarenLookUpEdit)(screen, name)
+                                                Dim glCode As TextEdit = Find(Of TextEdit)(screen, "txtGLCode")
+                                                Dim leave = Sub() GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(glCode, {New System.ComponentModel.CancelEventArgs()})
+                                                Press(screen, "btnNew")
+                                                PickFromList(combo("CMBGLCat"), "6")
+                                                ' A code that does not start with its category's digit is refused and cleared.
+                                                glCode.Text = "150001"
+                                                leave()
+                                                Assert.Equal(New String() {Class_EN_US.Str_GLCodeErr}, Messages.ToArray())
+                                                Assert.Equal("", glCode.Text)
+                                                Messages.Clear()
+                                                glCode.Text = code
+                                                leave()
+                                                Assert.Empty(Messages)
+                                                Find(Of TextEdit)(screen, "txtGLCDes").Text = "Courier charges"
+                                                Find(Of RadioGroup)(screen, "rgrpValuationGL").EditValue = False
+                                                PickFromList(combo("CMBTrialBal"), "PLR")
+                                                PickFromList(combo("CMBFRG"), "FRG60")
+                                                PickFromList(combo("CMBCashFlag"), "1")
+                                                PickFromList(combo("CMBExpensesFlag"), "11")
+                                                PressAnsweringYes(screen, "btnSave")
+                                                Assert.Equal(New String() {Class_EN_US.Str_ConfirmSave, Class_EN_US.Str_Done}, Messages.ToArray())
+
+                                                ' Picked again for editing, the saved code brings back its details.
+                                                Messages.Clear()
+                                                Press(screen, "btnEdit")
+                                                PickFromList(combo("CMBGLCode"), code)
+                                                Assert.Equal("Courier charges", Find(Of TextEdit)(screen, "txtGLCDes").Text)
+                                                Assert.Equal("6", CStr(combo("CMBGLCat").EditValue))
+                                                Assert.Equal("Cash", combo("CMBCashFlag").Text)
+                                                Assert.Equal("Taxable Expenses", combo("CMBExpensesFlag").Text)
+                                                Assert.False(CBool(Find(Of RadioGroup)(screen, "rgrpValuationGL").EditValue))
+                                                Find(Of TextEdit)(screen, "txtGLCDes").Text = "Courier and postage"
+                                                PressAnsweringYes(screen, "btnSave")
+                                                Assert.Equal(New String() {Class_EN_US.Str_ConfirmSave, Class_EN_US.Str_Done}, Messages.ToArray())
+                                            End Sub)
+        Dim saved As DataRow = AppServer.Store.Table("BoAAAGLChartSdf").Select("qGLCode = '" & code & "'").Single()
+        Assert.Equal("Courier and postage", CStr(saved("Description")))
+        Assert.Equal("PLR", CStr(saved("TBType")))
+        Assert.Equal("FRG60", CStr(saved("qRptGrpID")))
+        Assert.Equal("1", CStr(saved("CashFlag")))
+        Assert.Equal("11", CStr(saved("ExpFlag")))
+    End Sub
 End Class

@@ -196,4 +196,262 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
         Assert.Empty(Messages)
     End Sub
+
+    Private Shared Function BarButton(ByVal owner As Object, ByVal name As String) As DevExpress.XtraBars.BarItem
+        Return CType(owner.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(owner), DevExpress.XtraBars.BarItem)
+    End Function
+
+    ' COMPLIANCE > Breach Request Notification: the BR recipients are listed; New adds a recipient saved
+    ' in the store and listed again; the same e-mail a second time is refused as a duplicate.
+    <Fact>
+    Public Sub BreachNotificationAddsARecipientOnceOnly()
+        SignIn()
+        Dim email As String = "p5-" & Guid.NewGuid().ToString("N").Substring(0, 8) & "@localhost"
+        Dim frmNotification As New FormRABRNotification
+        OpenDialog(frmNotification,
+                   Sub()
+                       Dim view As GridView = ViewOf(frmNotification, "GridBR")
+                       Assert.Contains("compliance@localhost", Listed(view, "Email"))
+                       Assert.DoesNotContain("dealing@localhost", Listed(view, "Email"))
+                       Dim before As Integer = view.RowCount
+                       For Each attempt As String In {"first", "again"}
+                           WhenShown(Of FormLimitEmailAlert)(Sub(f)
+                                                                 Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtRecipient").EditValue = "Risk desk " & attempt
+                                                                 Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtEmail").EditValue = email
+                                                                 Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtDepartment").EditValue = "Risk"
+                                                                 Press(f, "BtnSave")
+                                                             End Sub)
+                           BarButton(frmNotification, "BtnNew").PerformClick()
+                       Next
+                       Assert.Equal(before + 1, view.RowCount)
+                       Assert.Contains(email, Listed(view, "Email"))
+                   End Sub)
+        Dim saved As DataRow() = StoreRows("_Limit_EmailAlertListSdf", "Email", email)
+        Assert.Single(saved)
+        Assert.Equal("Risk desk first", CStr(saved(0)("Recipient")))
+        Assert.Equal("BR", CStr(saved(0)("AlertType")))
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_ExistingDataDetected, Messages)
+    End Sub
+
+    ' CASH > Bank Book: View lists the fund's bank account movements with the running balance; with no
+    ' bank account chosen nothing is listed.
+    <Fact>
+    Public Sub BankBookListsTheMovementsWithARunningBalance()
+        SignIn()
+        Dim UC As New UcRCBankBook
+        OpenTab(UC, "Bank Book",
+                Sub()
+                    Dim view As GridView = ViewOf(UC, "gcBnkDetails")
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("FUND01")
+                    Press(UC, "btnView")
+                    Assert.Equal(0, view.RowCount)
+
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue("BANKAC01")
+                    Press(UC, "btnView")
+                    Dim ids As List(Of String) = Listed(view, "TranID")
+                    Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
+                    Assert.Equal(1200.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0002"), "CalBal")))
+                End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    ' COMPLIANCE > Radar Audit Report: the audit rows of the company are listed on opening, the date range
+    ' taken from the first and last; regenerating from the business date on is refused, from a past date it runs.
+    <Fact>
+    Public Sub RadarAuditReportListsTheAuditAndRegeneratesPastDatesOnly()
+        SignIn()
+        Dim UC As New UcRAGenReport
+        OpenTab(UC, "RadarAudit Report",
+                Sub()
+                    Dim view As GridView = ViewOf(UC, "gcBreachTran")
+                    Assert.Equal({"Single issuer limit", "Sector limit"}, Listed(view, "Attribute").ToArray())
+                    Dim fromDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtTradeDate")
+                    Assert.Equal(New Date(2026, 12, 9), fromDate.DateTime.Date)
+                    Assert.Equal(New Date(2026, 12, 11), Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtEndDate").DateTime.Date)
+
+                    Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+                    fromDate.DateTime = bizDate
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnBrowse")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_PleaseSelectADateLesserThantheBusinessDate, Messages)
+                    Assert.Equal(2, view.RowCount)
+
+                    fromDate.DateTime = New Date(2026, 12, 10)
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnBrowse")
+                    Assert.Contains("Generate RadarAudit Completed.", Messages)
+                    Press(UC, "btnLoadTran")
+                    Assert.Equal(2, view.RowCount)
+                End Sub)
+    End Sub
+
+    ' CASH > Cash Projection Listing: Load Cash Flow lists the projected cash flows of every fund when the
+    ' fund is left blank, and only the chosen fund's otherwise.
+    <Fact>
+    Public Sub CashProjectionListingListsAllFundsOrTheChosenOne()
+        SignIn()
+        Dim UC As New UCRCCashFlowProjection
+        OpenTab(UC, "Cash Projection Listing",
+                Sub()
+                    Dim view As GridView = ViewOf(UC, "grdTrn")
+                    Dim fund As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode")
+                    fund.SetMyValue("")
+                    Press(UC, "btnLoadAll")
+                    Dim funds As List(Of String) = Listed(view, "qFundCode")
+                    Assert.Contains("FUND01", funds)
+                    Assert.Contains("FUND02", funds)
+
+                    fund.SetMyValue("FUND02")
+                    Press(UC, "btnLoadAll")
+                    Assert.NotEqual(0, view.RowCount)
+                    Assert.Equal({"FUND02"}, Listed(view, "qFundCode").Distinct().ToArray())
+                    Assert.Contains("CSH02", Listed(view, "qCshID"))
+                End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    ' BOND > Quotation Entry Screen: the bond quotations are listed; New adds a quotation once its price is
+    ' given and its stock and counterparty are not quoted yet, and the list shows it.
+    <Fact>
+    Public Sub QuotationEntryAddsABondQuotationNotQuotedYet()
+        SignIn()
+        Dim UC As New UcRPQuotationEntryScreen
+        UC.Set_ProductType("BND")
+        OpenTab(UC, "Quotation Entry Screen",
+                Sub()
+                    Dim view As GridView = ViewOf(UC, "GridQuotation")
+                    Assert.Contains("QUOTAT02", Listed(view, "qQuotationID"))
+                    Assert.DoesNotContain("QUOTAT01", Listed(view, "qQuotationID"))
+                    Dim before As Integer = view.RowCount
+                    WhenShown(Of FormQuotationEntryScreen)(Sub(f)
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbStockCode").SetMyValue("5347")
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbCPCode").SetMyValue("BRK01")
+                                                               Press(f, "BtnNew")
+                                                               Assert.True(f.Visible)
+                                                               Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtPrice").EditValue = "3.125"
+                                                               Press(f, "BtnNew")
+                                                               Assert.Contains("Data repeat! Please select different Stock Code or CP Code.", Messages)
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbCPCode").SetMyValue("CUST01")
+                                                               Press(f, "BtnNew")
+                                                           End Sub)
+                    Press(UC, "BtnNew")
+                    Assert.Equal(before + 1, view.RowCount)
+                    Dim added As Integer = Listed(view, "qCPCode").IndexOf("CUST01")
+                    Assert.Equal("5347", CStr(view.GetRowCellValue(added, "qStockCode")))
+                    Assert.Equal(3.125, CDbl(view.GetRowCellValue(added, "Price")))
+                End Sub)
+        Dim saved As DataRow() = StoreRows("FoAAAQuotationTrn", "qCPCode", "CUST01").Where(Function(r) CStr(r("qStockCode")) = "5347").ToArray()
+        Assert.Single(saved)
+        Assert.Equal("BND", CStr(saved(0)("qProductType")))
+    End Sub
+
+    ' REPORT > Parameter Setting: choosing a user-defined report lists its parameters; a caption changed
+    ' and saved (confirmed) is kept on the report's template; with no report chosen Save asks nothing.
+    <Fact>
+    Public Sub ReportParameterSettingSavesTheChangedCaption()
+        SignIn()
+        Dim UC As New UCRRUSParamSetting
+        OpenTab(UC, "User Defined Report Parameter",
+                Sub()
+                    Press(UC, "btnSave")
+                    Assert.Empty(Messages)
+
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbRptName").SetMyValue("UDR_CASH_DAILY")
+                    Dim view As GridView = ViewOf(UC, "grdMain")
+                    Assert.Equal({"FundCode", "AsAt"}, Listed(view, "Param").ToArray())
+                    Assert.Equal("DATEPICKER", CStr(view.GetRowCellValue(1, "Control")))
+                    view.SetRowCellValue(1, "Caption", "Valuation date")
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnSave")
+                    Dim waited As Stopwatch = Stopwatch.StartNew()
+                    While Not Messages.Contains(FendarenMultilingual.Class_EN_US.Str_Done) AndAlso waited.ElapsedMilliseconds < 10000
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(20)
+                    End While
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_Done, Messages)
+                End Sub)
+        Dim template As DataRow = StoreRows("aaAAARptWizardTemplateSave", "vaRptName", "UDR_CASH_DAILY")(0)
+        Assert.Equal("FundCode,Fund|AsAt,Valuation date", CStr(template("UDParamList")))
+        Assert.Equal("LOOKUPEDIT|DATEPICKER", CStr(template("UDParamControl")))
+    End Sub
+
+    ' REPORT > DataSource Setting: Save with no data source named asks nothing; a new export source's query
+    ' gives its parameters (Read Param), saving keeps it in the store, and choosing it again lists them.
+    <Fact>
+    Public Sub DataSourceSettingSavesTheQueryParameters()
+        SignIn()
+        Dim procName As String = "pExpP5" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim query As String = "SELECT * FROM BoAAAPositionMst WHERE qFundCode = @Fund AND PosDate = @AsAt"
+        Dim UC As New UCRRRptUserTableSetting
+        OpenTab(UC, "Datasource Setting",
+                Sub()
+                    Press(UC, "btnSave")
+                    Assert.Empty(Messages)
+
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbProcName").SetMyValue(procName)
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "CmbProcType").SetMyValue("E")
+                    Find(Of DevExpress.XtraEditors.MemoEdit)(UC, "MemoQuery").EditValue = query
+                    Press(UC, "btnReadParam")
+                    Dim view As GridView = ViewOf(UC, "grdMst")
+                    Assert.Equal({"@Fund", "@AsAt"}, Listed(view, "Param").ToArray())
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnSave")
+                    Dim waited As Stopwatch = Stopwatch.StartNew()
+                    While StoreRows("aaAAARptUserRptProcSetting", "qProcName", procName).Length = 0 AndAlso waited.ElapsedMilliseconds < 10000
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(20)
+                    End While
+                    Assert.Equal(0, view.RowCount)
+
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbProcName").SetMyValue(procName)
+                    Assert.Equal({"@Fund", "@AsAt"}, Listed(view, "Param").ToArray())
+                    Assert.Equal(query, CStr(Find(Of DevExpress.XtraEditors.MemoEdit)(UC, "MemoQuery").EditValue))
+                End Sub)
+        Dim saved As DataRow = StoreRows("aaAAARptUserRptProcSetting", "qProcName", procName)(0)
+        Assert.Equal("E", CStr(saved("Type")))
+        Assert.Equal("@Fund,|@AsAt,", CStr(saved("Param")))
+    End Sub
+
+    ' CASH > Money Market Report Printing: Load lists each fund's cash flow for the business date, with
+    ' the cash available and the closing bank balance.
+    <Fact>
+    Public Sub MoneyMarketReportLoadsTheFundsCashFlow()
+        SignIn()
+        Dim UC As New UCRCRptPrinting
+        OpenTab(UC, "Money Market Report",
+                Sub()
+                    Press(UC, "btnLoadNOCF")
+                    Dim view As GridView = ViewOf(UC, "GcCashFlow")
+                    Dim funds As List(Of String) = Listed(view, "qFundCode")
+                    Assert.Equal(145000.0, CDbl(view.GetRowCellValue(funds.IndexOf("FUND01"), "CashAvailable")))
+                    Assert.Equal(35000.0, CDbl(view.GetRowCellValue(funds.IndexOf("FUND02"), "ClosingBankBalance")))
+                End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub SurveyH21b()
+        SignIn()
+        Dim log As New Text.StringBuilder
+        For Each maker As Func(Of Control) In New Func(Of Control)() {
+                Function() New UcRCFoCashPlacementEdit, Function() New UcRCOmnibusPlacementEdit, Function() New UCRCOmnibusPlacement,
+                Function() New UcRCCashProposedDeal, Function() New UCRCFundBankDetails, Function() New UCRBBondOrder,
+                Function() New UcUTFEntry, Function() New UCRRReportListSetting, Function() New UCRRExcelReport2}
+            Dim UC As Control = Nothing
+            Try
+                UC = maker()
+                OpenTab(UC, UC.GetType().Name, Sub()
+                                                   For i As Integer = 1 To 20
+                                                       Application.DoEvents()
+                                                       Threading.Thread.Sleep(20)
+                                                   Next
+                                                   Process.Start("import", "-window root /tmp/h21b-" & UC.GetType().Name & ".png").WaitForExit()
+                                               End Sub)
+                log.AppendLine(UC.GetType().Name & ": " & String.Join(" || ", Messages))
+            Catch ex As Exception
+                log.AppendLine(If(UC Is Nothing, "?", UC.GetType().Name) & " FAILED " & ex.ToString())
+            End Try
+        Next
+        IO.File.WriteAllText("/tmp/h21b-survey.txt", log.ToString())
+    End Sub
 End Class

@@ -8,6 +8,16 @@ Public Class ScreensOfPiece6Tests
         Return CType(grid._Grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(column))).ToList()
     End Function
 
+    ''' <summary>A day from the one given on, with no stored row of those rows within four days of it.</summary>
+    Private Shared Function FreeDay(ByVal table As String, ByVal rows As String, ByVal dateColumn As String, ByVal from As Date) As Date
+        Dim taken As List(Of Date) = AppServer.Store.Table(table).Select(rows).Select(Function(r) CDate(r(dateColumn)).Date).ToList()
+        Dim day As Date = from
+        While taken.Any(Function(d) Math.Abs((d - day).TotalDays) <= 4)
+            day = day.AddDays(5)
+        End While
+        Return day
+    End Function
+
     ' Loan > Setting > Borrower: the borrower list; New opens the borrower form, a borrower with no
     ' code is not saved, a filled one is saved and listed again.
     <Fact>
@@ -81,5 +91,515 @@ Public Class ScreensOfPiece6Tests
                                           uc.chkAll.Checked = True
                                           Assert.All(rows, Sub(r) Assert.True(CBool(r("Select"))))
                                       End Sub)
+    End Sub
+    ' Portfolio > Benchmark Rate: a search with no benchmark code is stopped by the screen's check; a
+    ' range with no rates gives a new row for its first day, which is saved with the rate typed in
+    ' and listed by the next search.
+    <Fact>
+    Public Sub BenchmarkRateIsAddedAndListedAgain()
+        SignIn()
+        Dim day As Date = FreeDay("aaAAARateBenchmarkSdf", "qBenchmarkCode = 'QBENCH01'", "qDate", New Date(2031, 1, 1))
+        Dim frmbenchmarkRate = New FormBenchmarkRate
+        Dim listedAgain As DataTable = Nothing
+        OpenDialog(frmbenchmarkRate, Sub()
+                                         frmbenchmarkRate.BtnSearch.PerformClick()
+                                         Assert.Null(frmbenchmarkRate.gcRate.DataSource)
+                                         frmbenchmarkRate.CmbBenchmarkCode.EditValue = "QBENCH01"
+                                         frmbenchmarkRate.dtpStartDate.DateTime = day
+                                         frmbenchmarkRate.dtpEndDate.DateTime = day.AddDays(3)
+                                         frmbenchmarkRate.BtnSearch.PerformClick()
+                                         frmbenchmarkRate.gcRateView.SetRowCellValue(0, "Rate", 3.125D)
+                                         Answers.Enqueue(DialogResult.Yes)
+                                         frmbenchmarkRate.BtnSave.PerformClick()
+                                         Assert.Null(frmbenchmarkRate.gcRate.DataSource)
+                                         frmbenchmarkRate.CmbBenchmarkCode.EditValue = "QBENCH01"
+                                         frmbenchmarkRate.dtpStartDate.DateTime = day.AddDays(-1)
+                                         frmbenchmarkRate.dtpEndDate.DateTime = day.AddDays(1)
+                                         frmbenchmarkRate.BtnSearch.PerformClick()
+                                         listedAgain = CType(frmbenchmarkRate.gcRate.DataSource, DataTable)
+                                     End Sub)
+        Dim row As DataRow = Assert.Single(listedAgain.Rows.Cast(Of DataRow)())
+        Assert.Equal(day, CDate(row("qDate")))
+        Assert.Equal(3.125D, CDec(row("Rate")))
+        Assert.Equal(3, Messages.Count)
+    End Sub
+
+    ' Portfolio > Restricted Passwords: a blank entry is ignored, two passwords are added to the list
+    ' and the server's store, and the one removed leaves both.
+    <Fact>
+    Public Sub RestrictedPasswordsAreAddedAndRemoved()
+        SignIn()
+        Dim stamp As String = DateTime.Now.ToString("HHmmssfff")
+        Dim added As New List(Of String)
+        Using frmRP = New FormRestrictedPassword
+            OpenDialog(frmRP, Sub()
+                                  frmRP.TxtPassword.Text = "   "
+                                  frmRP.BtnAddPass.PerformClick()
+                                  For Each pw As String In {"Keep" & stamp, "Drop" & stamp}
+                                      frmRP.TxtPassword.Text = pw
+                                      frmRP.BtnAddPass.PerformClick()
+                                  Next
+                                  added.AddRange(frmRP.ListPassword.Items.Cast(Of Object).Select(Function(o) CStr(o)))
+                                  frmRP.ListPassword.SelectedItem = "Drop" & stamp
+                                  frmRP.BtnRemovePass.PerformClick()
+                                  Assert.Equal({"Keep" & stamp}, frmRP.ListPassword.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+                              End Sub)
+        End Using
+        Assert.Equal({"Keep" & stamp, "Drop" & stamp}, added.ToArray())
+        Dim stored = AppServer.Store.Table("_UserRestrictedPassword").Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qRestrictedPassword"))).ToList()
+        Assert.Contains("Keep" & stamp, stored)
+        Assert.DoesNotContain("Drop" & stamp, stored)
+    End Sub
+    ' Loan > Application: New opens the application form; saved with nothing filled it lists what is
+    ' missing and stays open; filled in, it is saved as pending with no security agent and listed.
+    <Fact>
+    Public Sub LoanApplicationIsAddedAndListed()
+        SignIn()
+        Dim code As String = "LA" & DateTime.Now.ToString("HHmmssfff")
+        Dim uc As New UcRLApplication
+        Dim warnings As New List(Of String)
+        Dim stillOpenWhenEmpty As Boolean = False
+        OpenTab(uc, "Loan Application", Sub()
+                                            Assert.Contains("LOANAC01", Listed(uc.GridUC1, "qLoanAccCode"))
+                                            WhenShown(Of FormRLApplicationSdf)(Sub(f)
+                                                                                   f.btnSave.PerformClick()
+                                                                                   stillOpenWhenEmpty = f.Visible
+                                                                                   warnings.AddRange(f.lbWarning.Items.Cast(Of Object).Select(Function(o) CStr(o)))
+                                                                                   f.txtLoanAccCode.Text = code
+                                                                                   f.cmbLoanPurpose.SelectedIndex = 0
+                                                                                   f.cmbLoanType.SelectedIndex = 1
+                                                                                   f.cmbLoanNature.SelectedIndex = 0
+                                                                                   f.cmbCurrCode.SetMyValue("MYR")
+                                                                                   f.calcProposeAmt.Value = 2500000D
+                                                                                   f.cmbBorrower.SetMyValue("BORROW01")
+                                                                                   f.cmbIntBasis.SelectedIndex = 2
+                                                                                   f.calcBasisPtSpread.Value = 25D
+                                                                                   f.txtAmortisationPeriod.Text = "36"
+                                                                                   f.txtRoundDecPoint.Text = "2"
+                                                                                   f.cmbRoundOption.SelectedIndex = 1
+                                                                                   f.cmbHoldingBasis.SelectedIndex = 1
+                                                                                   f.cmbLoanCallable.SelectedIndex = 0
+                                                                                   f.cmbCountryCal.SetMyValue("MY")
+                                                                                   f.cmbCollateral.SelectedIndex = 0
+                                                                                   f.btnSave.PerformClick()
+                                                                               End Sub)
+                                            uc.GridUC1._ToolBar.Items("BtnNew1").PerformClick()
+                                            Assert.Contains(code, Listed(uc.GridUC1, "qLoanAccCode"))
+                                        End Sub)
+        Assert.True(stillOpenWhenEmpty)
+        Assert.Equal(5, warnings.Count)
+        Dim saved As DataRow = Assert.Single(AppServer.Store.Table("BoLonApplicationSdf").Select("qLoanAccCode = '" & code & "'"))
+        Assert.Equal("P", CStr(saved("Status")))
+        Assert.Equal("N/A", CStr(saved("qSecAgentCode")))
+        Assert.Equal(2500000D, CDec(saved("ProposedLoanAmt")))
+        Assert.Equal(3, CInt(saved("IntBasis")))
+        Assert.Equal(0, CInt(saved("HoldingBasis")))
+        Assert.Equal(MainMdl.MYLanguage.Str_RecordSaved, Messages.Last())
+    End Sub
+
+    ' Property > Valuation: a property's valuations are listed; New without a property opens nothing;
+    ' the valuation form refuses a date already valued and saves a new one, listed again.
+    <Fact>
+    Public Sub PropertyValuationIsAddedAndListed()
+        SignIn()
+        Dim day As Date = FreeDay("BoProValuationHst", "qStockCode = 'PR001'", "ValueDate", New Date(2027, 1, 1))
+        Dim uc As New UcRProValuation
+        Dim openAfterDuplicate As Boolean = False
+        Dim dates As List(Of Date) = Nothing
+        Dim before As List(Of Date) = Nothing
+        OpenTab(uc, "Valuation", Sub()
+                                     uc.BtnNew.PerformClick()
+                                     uc.CmbStockCode.SetMyValue("PR001")
+                                     uc.BtnRefresh.PerformClick()
+                                     before = CType(uc.GridValuation.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDate(r("ValueDate")).Date).ToList()
+                                     WhenShown(Of FormRProValuation)(Sub(f)
+                                                                         For Each box In AllControls(f).OfType(Of TextEdit)().Where(Function(t) t.Name.StartsWith("Txt"))
+                                                                             box.Text = "2"
+                                                                         Next
+                                                                         f.TxtLandValue.Text = "450000"
+                                                                         f.TxtPropValue.Text = "1250000"
+                                                                         f.CmbValuer.SetMyValue("Valuer One")
+                                                                         f.CmbTenant.SetMyValue("Anchor Tenant")
+                                                                         f.dtValueDate.DateTime = New Date(2026, 1, 2)
+                                                                         f.BtnSave.PerformClick()
+                                                                         openAfterDuplicate = f.Visible
+                                                                         f.dtValueDate.DateTime = day
+                                                                         f.BtnSave.PerformClick()
+                                                                     End Sub)
+                                     uc.BtnNew.PerformClick()
+                                     dates = CType(uc.GridValuation.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDate(r("ValueDate")).Date).ToList()
+                                 End Sub)
+        Assert.True(openAfterDuplicate)
+        Assert.Contains(New Date(2026, 1, 2), before)
+        Assert.Equal(before.Concat({day}).OrderBy(Function(d) d).ToArray(), dates.OrderBy(Function(d) d).ToArray())
+        Dim saved As DataRow = Assert.Single(AppServer.Store.Table("BoProValuationHst").Select("qStockCode = 'PR001'").Where(Function(r) CDate(r("ValueDate")).Date = day))
+        Assert.Equal(1250000D, CDec(saved("PropertyValue")))
+        Assert.Equal("Valuer One", CStr(saved("Valuer")))
+        Assert.Equal(2, Messages.Count)
+    End Sub
+    ' Property > Expenses Payment: a payment with no amount is not saved; a filled one gets a new
+    ' transaction id and is listed; Delete answered No keeps it, answered Yes removes it.
+    <Fact>
+    Public Sub PropertyExpensesPaymentIsAddedAndDeleted()
+        SignIn()
+        Dim uc As New UcRProExpPayment
+        Dim openWithoutAmount As Boolean = False
+        Dim newId As String = Nothing
+        Dim storedAmount As Decimal = 0
+        Dim afterNo As List(Of String) = Nothing
+        Dim afterYes As List(Of String) = Nothing
+        Dim ids As Func(Of List(Of String)) = Function() CType(uc.GridExpPayment.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qProPaymentTrxID"))).ToList()
+        OpenTab(uc, "Expenses Payment", Sub()
+                                            uc.CmbStockCode.SetMyValue("PR001")
+                                            uc.BtnRefresh.PerformClick()
+                                            Dim before As List(Of String) = ids()
+                                            Assert.Contains("PROPAY03", before)
+                                            WhenShown(Of FormRProExpPayment)(Sub(f)
+                                                                                 f.CmbExpensesType.SetMyValue("PROEXP01")
+                                                                                 f.dtPayDate.DateTime = New Date(2026, 2, 10)
+                                                                                 f.dtAccDate.DateTime = New Date(2026, 2, 12)
+                                                                                 f.BtnSave.PerformClick()
+                                                                                 openWithoutAmount = f.Visible
+                                                                                 f.TxtAmount.Text = "1875.40"
+                                                                                 f.BtnSave.PerformClick()
+                                                                             End Sub)
+                                            uc.BtnNew.PerformClick()
+                                            newId = Assert.Single(ids().Except(before))
+                                            storedAmount = CDec(AppServer.Store.Table("BoProExpPaymentTrn").Select("qProPaymentTrxID = '" & newId & "'")(0)("Amount"))
+                                            uc.GridView.FocusedRowHandle = ids().IndexOf(newId)
+                                            Answers.Enqueue(DialogResult.No)
+                                            uc.BtnDelete.PerformClick()
+                                            afterNo = ids()
+                                            uc.GridView.FocusedRowHandle = ids().IndexOf(newId)
+                                            Answers.Enqueue(DialogResult.Yes)
+                                            uc.BtnDelete.PerformClick()
+                                            afterYes = ids()
+                                        End Sub)
+        Assert.True(openWithoutAmount)
+        Assert.Equal(1875.4D, storedAmount)
+        Assert.Contains(newId, afterNo)
+        Assert.DoesNotContain(newId, afterYes)
+        Assert.Contains("PROPAY03", afterYes)
+        Assert.Empty(AppServer.Store.Table("BoProExpPaymentTrn").Select("qProPaymentTrxID = '" & newId & "'"))
+        Assert.Equal(4, Messages.Count)
+    End Sub
+    ''' <summary>A click on the control, as the user's (the screens handle its Click).</summary>
+    Private Shared Sub ClickOn(ByVal grid As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
+    ' Private Banking > Trading Loss Input: List shows the bond deals with no trading loss; a deal
+    ' clicked is taken as the loss's deal, saved with its type, method and remarks, and the form is
+    ' cleared for the next one.
+    <Fact>
+    Public Sub TradingLossIsKeyedForAListedDeal()
+        SignIn()
+        Dim uc As New UcRPTradingLoss
+        Dim listed As List(Of String) = Nothing
+        Dim dealTaken As String = Nothing
+        OpenTab(uc, "Trading Loss Input", Sub()
+                                              Assert.False(uc.btnSave.Enabled)
+                                              uc.btnList.PerformClick()
+                                              listed = CType(uc.grdMain.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qBndTrnID"))).ToList()
+                                              uc.grdVTrn.FocusedRowHandle = listed.IndexOf("BNDTRN9002")
+                                              ClickOn(uc.grdMain)
+                                              dealTaken = CStr(uc.qEventTrxID.EditValue)
+                                              uc.cmbTypeOfLoss.SetMyValue("PRICE")
+                                              uc.cmbMethodOfDeduction.SetMyValue("DEALER")
+                                              uc.rtbDealerDesc.Text = "Keyed against the wrong fund"
+                                              uc.btnSave.PerformClick()
+                                              Assert.False(uc.btnSave.Enabled)
+                                              Assert.Equal("", CStr(uc.qEventTrxID.EditValue))
+                                          End Sub)
+        Assert.Contains("BNDTRN9001", listed)
+        Assert.DoesNotContain("BNDTRN9003", listed)
+        Assert.Equal("BNDTRN9002", dealTaken)
+        Dim saved As DataRow = Assert.Single(AppServer.Store.Table("FoAAATradingLostTrn").Select("qEventTrxID = 'BNDTRN9002'"))
+        Assert.Equal("PRICE", CStr(saved("TypeOfLoss")))
+        Assert.Equal("DEALER", CStr(saved("MethodOfDeduction")))
+        Assert.Equal("Keyed against the wrong fund", CStr(saved("DealerDesc")))
+        Assert.StartsWith("TRL", CStr(saved("qTradeLossID")))
+        Assert.Contains("BNDTRN9002", Assert.Single(Messages))
+    End Sub
+
+    ' Private Banking > Trading Loss Approval: List shows the losses not yet approved; the one clicked
+    ' is shown with its type and dealer, and Approve records the approver and remarks on it.
+    <Fact>
+    Public Sub TradingLossIsApproved()
+        SignIn()
+        Dim uc As New UcRPTradingLossApproval
+        Dim listed As List(Of String) = Nothing
+        OpenTab(uc, "Trading Loss Approval", Sub()
+                                                 Assert.False(uc.btnApprove.Enabled)
+                                                 uc.btnList.PerformClick()
+                                                 listed = CType(uc.grdMain.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qTradeLostID"))).ToList()
+                                                 uc.grdVTrn.FocusedRowHandle = listed.IndexOf("TRL00009601")
+                                                 ClickOn(uc.grdMain)
+                                                 Assert.Equal("BNDTRN9003", CStr(uc.qEventTrxID.EditValue))
+                                                 Assert.Equal("PRICE", CStr(uc.txtTypeLosses.EditValue))
+                                                 uc.rtbAppRemarks.Text = "Approved after review"
+                                                 uc.btnApprove.PerformClick()
+                                                 Assert.False(uc.btnApprove.Enabled)
+                                             End Sub)
+        Assert.DoesNotContain("N/A", listed)
+        Dim approved As DataRow = Assert.Single(AppServer.Store.Table("FoAAATradingLostTrn").Select("qTradeLossID = 'TRL00009601'"))
+        Assert.Equal("admin", CStr(approved("ApprovalBy")))
+        Assert.Equal("Approved after review", CStr(approved("ApprovalRemarks")))
+        Assert.Contains("TRL00009601", Assert.Single(Messages))
+    End Sub
+
+    ' Portfolio > Bond Cashflow Static: Add with no stock code adds nothing; two rates are added, the
+    ' same stock and date twice is refused as a duplicate; Save stores them and Search lists them.
+    <Fact>
+    Public Sub BondCashflowRatesAreAddedSavedAndSearched()
+        SignIn()
+        Dim histDate As New Date(2026, 3, 31)
+        Dim added As Integer = -1
+        Dim afterEmptyAdd As Integer = -1
+        Dim searched As List(Of DataRow) = Nothing
+        Using frmbondCash = New FormBNDCshFlow
+            OpenDialog(frmbondCash, Sub()
+                                        Dim addRate = Sub(stock As String, source As String, balance As Decimal, rate As Decimal)
+                                                          frmbondCash.CmbStockCode.SetMyValue(stock)
+                                                          frmbondCash.dtpHistDate.DateTime = histDate
+                                                          frmbondCash.cmbSource.SelectedItem = source
+                                                          frmbondCash.calBalMaturityVal.EditValue = balance
+                                                          frmbondCash.calCashflowRate.EditValue = rate
+                                                          frmbondCash.btnAdd.PerformClick()
+                                                      End Sub
+                                        addRate("", "INCOME", 100D, 1.5D)
+                                        afterEmptyAdd = CType(frmbondCash.GCCashflowRate.DataSource, DataTable).Rows.Count
+                                        addRate("MGS2030", "INCOME", 1000000D, 3.875D)
+                                        addRate("MGS2030", "CAPITAL", 5D, 1D)
+                                        addRate("5347", "CAPITAL", 250000D, 2.25D)
+                                        added = CType(frmbondCash.GCCashflowRate.DataSource, DataTable).Rows.Count
+                                        Answers.Enqueue(DialogResult.Yes)
+                                        frmbondCash.btnSave.PerformClick()
+                                        frmbondCash.CmbStockCode.SetMyValue("MGS2030")
+                                        frmbondCash.dtpHistDate.DateTime = histDate
+                                        ClickOn(frmbondCash.PictureEditSearch)
+                                        searched = CType(frmbondCash.GCCashflowRate.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                    End Sub)
+        End Using
+        Assert.Equal(0, afterEmptyAdd)
+        Assert.Equal(2, added)
+        Dim listed As DataRow = Assert.Single(searched)
+        Assert.Equal(3.875D, CDec(listed("CashFlowRate")))
+        Assert.Equal("INCOME", CStr(listed("Source")))
+        Assert.Equal(histDate, CDate(listed("HistoryDate")))
+        Assert.Single(AppServer.Store.Table("aaBNDVariableRateSdf").Select("qStockCode = '5347'"))
+        Assert.Equal("Duplicated entry, please select another Stock Code or Start Date.", Messages(0))
+        Assert.Equal(3, Messages.Count)
+    End Sub
+
+    ' Portfolio > Bond Inflation Index: a range with no index values gives a new row; moved onto a day
+    ' already stored outside the range, Save asks before replacing it, and the stored value is replaced.
+    <Fact>
+    Public Sub InflationIndexReplacesAStoredDayWhenConfirmed()
+        SignIn()
+        Dim frm As New FormBNDInflationIndex
+        Dim generated As Integer = -1
+        OpenDialog(frm, Sub()
+                            frm.CmbIndexType.EditValue = "CPIMY96"
+                            frm.dtpStartDate.DateTime = New Date(2026, 6, 1)
+                            frm.dtpEndDate.DateTime = New Date(2026, 6, 3)
+                            frm.BtnSearch.PerformClick()
+                            generated = frm.gcIndexView.RowCount
+                            frm.gcIndexView.SetRowCellValue(0, "HistoryDate", New Date(2026, 5, 1))
+                            frm.gcIndexView.SetRowCellValue(0, "IndexValue", 121.75D)
+                            Answers.Enqueue(DialogResult.Yes)
+                            Answers.Enqueue(DialogResult.Yes)
+                            frm.BtnSave.PerformClick()
+                        End Sub)
+        Assert.Equal(1, generated)
+        Dim stored As DataRow = Assert.Single(AppServer.Store.Table("aaBNDInflationIndex").Select("qIndexCode = 'CPIMY96'"))
+        Assert.Equal(New Date(2026, 5, 1), CDate(stored("HistoryDate")))
+        Assert.Equal(121.75D, CDec(stored("IndexValue")))
+        Assert.Equal(4, Messages.Count)
+        Assert.StartsWith(MainMdl.MYLanguage.Str_ExistingDataDetected, Messages(2))
+    End Sub
+
+    ' Portfolio > Issue Size: a stock's issue sizes in the range are listed; an edited size survives a
+    ' new search answered No, and Save stores the edit.
+    <Fact>
+    Public Sub IssueSizeIsEditedAndSaved()
+        SignIn()
+        Dim frm As New FormIssueSize
+        Dim listedSize As Decimal = 0
+        Dim keptAfterNo As Decimal = 0
+        OpenDialog(frm, Sub()
+                            frm.CmbStockCode.EditValue = "MGS2030"
+                            frm.dtpStartDate.DateTime = New Date(2026, 3, 30)
+                            frm.dtpEndDate.DateTime = New Date(2026, 4, 2)
+                            frm.BtnSearch.PerformClick()
+                            listedSize = CDec(frm.gcIssueSizeView.GetRowCellValue(0, "IssueSize"))
+                            frm.gcIssueSizeView.SetRowCellValue(0, "IssueSize", 5500000000D)
+                            Answers.Enqueue(DialogResult.No)
+                            frm.BtnSearch.PerformClick()
+                            keptAfterNo = CDec(frm.gcIssueSizeView.GetRowCellValue(0, "IssueSize"))
+                            Answers.Enqueue(DialogResult.Yes)
+                            frm.BtnSave.PerformClick()
+                            Assert.Null(frm.gcIssueSize.DataSource)
+                        End Sub)
+        Assert.Equal(5000000000D, listedSize)
+        Assert.Equal(5500000000D, keptAfterNo)
+        Dim stored As DataRow = Assert.Single(AppServer.Store.Table("aaAAAIssueSizeSdf").Select("qStockCode = 'MGS2030'"))
+        Assert.Equal(5500000000D, CDec(stored("IssueSize")))
+        Assert.Equal(3, Messages.Count)
+    End Sub
+
+    ' Private Banking > Dash Board: the instructions in progress are listed with their status and deal
+    ' type in words and the fund's name; Excel writes the list to the file the user names.
+    <Fact>
+    Public Sub DashBoardListsInstructionsAndExportsThem()
+        SignIn()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "h22-dash-" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim uc As New UcRPBDashBoard
+        Dim mine As DataRow = Nothing
+        OpenTab(uc, "Dash Board", Sub()
+                                      uc.BtnRefresh.PerformClick()
+                                      mine = CType(uc.GridDash.DataSource, DataTable).Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("PCM")) = "PCM96")
+                                      ChooseFile(path)
+                                      uc.BtnExcel.PerformClick()
+                                  End Sub)
+        Assert.Equal("BND", CStr(mine("ProductType")))
+        Assert.Equal("SELL", CStr(mine("TrnCode")))
+        Assert.Equal("ORDER TAKEN", CStr(mine("Status")))
+        Assert.StartsWith("FUND02 - ", CStr(mine("FundCode")))
+        Assert.True(CStr(mine("FundCode")).Length > "FUND02 - ".Length)
+        Assert.Equal(250750.25, CDbl(mine("NetProceed")))
+        Dim sheet As NPOI.SS.UserModel.ISheet
+        Using file As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
+            sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(file).GetSheetAt(0)
+        End Using
+        IO.File.Delete(path)
+        Dim exported As New List(Of String)
+        For r As Integer = 1 To sheet.LastRowNum
+            Dim cells As List(Of String) = sheet.GetRow(r).Cells.Select(Function(c) c.ToString()).ToList()
+            If cells.Contains("PCM96") Then exported = cells
+        Next
+        Assert.Contains("SELL", exported)
+        Assert.Contains("ORDER TAKEN", exported)
+        Assert.Contains("CP096", exported)
+    End Sub
+
+    ' Property > Buy | Sell: a purchase with nothing keyed is not saved; a new property bought is
+    ' stored as a property and as a security of the PRO product type, and the screen is cleared.
+    <Fact>
+    Public Sub PropertyPurchaseIsStoredAsANewProperty()
+        SignIn()
+        Dim code As String = "PB" & DateTime.Now.ToString("HHmmssfff")
+        Dim uc As New UcRProBuySell
+        Dim costShown As String = Nothing
+        OpenTab(uc, "BUY | SELL", Sub()
+                                      uc.CmbFundCode.SetMyValue("FUND01")
+                                      GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                      uc.CmbTranMode.SelectedIndex = 0
+                                      uc.BtnSave.PerformClick()
+                                      Assert.Empty(AppServer.Store.Table("aaProSecurityPdf").Select("qStockCode = '" & code & "'"))
+                                      uc.TxtStockCode.Text = code
+                                      uc.TxtPropertyName.Text = "Menara Test"
+                                      uc.TxtDesc.Text = "Office tower"
+                                      uc.CmbCountry.SetMyValue("MY")
+                                      uc.CmbFunCurrency.SetMyValue("MYR")
+                                      uc.CmbPropertyType.SetMyValue("COMM")
+                                      uc.TxtAddress.Text = "1 Jalan Test, Kuala Lumpur"
+                                      uc.TxtLocationCode.Text = "KL01"
+                                      uc.TxtLocationRating.Text = "A"
+                                      uc.TxtCostSC.Text = "1250000"
+                                      costShown = uc.TxtCostSC.Text
+                                      uc.TxtExchangeRate.Text = "1"
+                                      uc.TxtStampDuty.Text = "25000"
+                                      uc.TxtOtherExpenses.Text = "1500"
+                                      uc.TxtRemark.Text = "Bought for rental income"
+                                      uc.CmbCP.SetMyValue("CP001")
+                                      uc.BtnSave.PerformClick()
+                                      Assert.Equal("", uc.TxtStockCode.Text)
+                                  End Sub)
+        Assert.Equal("1,250,000.00", costShown)
+        Dim pro As DataRow = Assert.Single(AppServer.Store.Table("aaProSecurityPdf").Select("qStockCode = '" & code & "'"))
+        Assert.Equal("1 Jalan Test, Kuala Lumpur", CStr(pro("Address")))
+        Dim security As DataRow = Assert.Single(AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & code & "'"))
+        Assert.Equal("Menara Test", CStr(security("StockName")))
+        Assert.Equal("PRO", CStr(security("qProductType")))
+        Assert.Equal(MainMdl.MYLanguage.Str_SuccessfullySaved, Assert.Single(Messages))
+    End Sub
+    ' Property > Rent: a rent with nothing keyed is not saved; the parcel picked brings its lettable
+    ' area, the rent per square foot typed gives the gross rent, and the rent is saved on the parcel,
+    ' now let to the tenant, and the screen is cleared.
+    <Fact>
+    Public Sub ParcelIsRentedOut()
+        SignIn()
+        Dim uc As New UcRProRentParcel
+        Dim area As String = Nothing
+        Dim gross As String = Nothing
+        OpenTab(uc, "Rent", Sub()
+                                uc.BtnSave.PerformClick()
+                                uc.CmbFundCode.SetMyValue("FUND01")
+                                uc.CmbStockCode.SetMyValue("PR001")
+                                uc.CmbParcelCode.SetMyValue("PARCEL96")
+                                GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbParcelCode, {EventArgs.Empty})
+                                area = uc.TxtLettableArea.Text
+                                uc.TxtRentPerSF.Text = "3.5"
+                                gross = uc.TxtGrossRent.Text
+                                uc.TxtRentPeriod.Text = "24"
+                                uc.dtStartDate.DateTime = New Date(2026, 7, 1)
+                                uc.TxtRentFreePeriod.Text = "2"
+                                uc.TxtRentDeposit.Text = "8400"
+                                uc.TxtOtherDeposit.Text = "500"
+                                uc.CmbRentDepositType.SetMyValue("CSH")
+                                uc.CmbTenant.SetMyValue("CUST01")
+                                uc.CmbCP.SetMyValue("BRK01")
+                                uc.TxtRemark.Text = "Two year lease"
+                                uc.BtnSave.PerformClick()
+                                Assert.Equal("", uc.TxtLettableArea.Text)
+                            End Sub)
+        Assert.Equal("1200", area)
+        Assert.Equal("4200", gross)
+        Dim parcel As DataRow = Assert.Single(AppServer.Store.Table("aaProParcelPdf").Select("qParcelCode = 'PARCEL96'"))
+        Assert.Equal(3.5, CDbl(parcel("RentPerSF")))
+        Assert.Equal(4200.0, CDbl(parcel("GrossRent")))
+        Assert.Equal(New Date(2026, 7, 1), CDate(parcel("AgreementStartDate")))
+        Assert.Equal("CUST01", CStr(parcel("qCPCode")))
+        Assert.Equal(1, CInt(parcel("RentedFlag")))
+        Assert.Equal(MainMdl.MYLanguage.Str_SuccessfullySaved, Assert.Single(Messages))
+    End Sub
+    ' Portfolio > Bond LCDNCD Process Flow: the bond picked shows its name and dates; an LCD moved more
+    ' than 3 months asks first and, cancelled, stays on the page; dates moved within 3 months go on to
+    ' the coupons (none: no reversal date), and Process stores the new LCD and NCD on the bond.
+    <Fact>
+    Public Sub BondLcdNcdIsChangedThroughTheWizard()
+        SignIn()
+        Dim frmLCDNCD = New FormBondLCDNCDWizard
+        Dim nameShown As String = Nothing
+        Dim lcdShown As Date
+        Dim pageAfterCancel As String = Nothing
+        Dim pageAfterNext As String = Nothing
+        OpenDialog(frmLCDNCD, Sub()
+                                  Dim nextButton As IButtonControl = frmLCDNCD.AcceptButton
+                                  nextButton.PerformClick()
+                                  frmLCDNCD.cmbStockCode.EditValue = "BND96"
+                                  nameShown = frmLCDNCD.TxtBndName.Text
+                                  lcdShown = frmLCDNCD.dtpLCD.DateTime
+                                  frmLCDNCD.dtpLCD.DateTime = New Date(2026, 5, 15)
+                                  Answers.Enqueue(DialogResult.Cancel)
+                                  nextButton.PerformClick()
+                                  pageAfterCancel = frmLCDNCD.WCBondLCDNCD.SelectedPage.Name
+                                  frmLCDNCD.dtpLCD.DateTime = New Date(2026, 10, 15)
+                                  frmLCDNCD.dtpNCD.DateTime = New Date(2027, 4, 15)
+                                  nextButton.PerformClick()
+                                  pageAfterNext = frmLCDNCD.WCBondLCDNCD.SelectedPage.Name
+                                  Assert.False(frmLCDNCD.DTPReversalDate.Enabled)
+                                  frmLCDNCD.btnProcess.PerformClick()
+                              End Sub)
+        Assert.Equal("Wizard Sample Bond", nameShown)
+        Assert.Equal(New Date(2026, 9, 15), lcdShown)
+        Assert.Equal("WPGBondSecurity", pageAfterCancel)
+        Assert.Equal("WPGBndCouponTrn", pageAfterNext)
+        Dim bond As DataRow = Assert.Single(AppServer.Store.Table("aaBndSecurityPdf").Select("qStockCode = 'BND96'"))
+        Assert.Equal(New Date(2026, 10, 15), CDate(bond("LCD")))
+        Assert.Equal(New Date(2027, 4, 15), CDate(bond("NCD")))
+        Assert.Equal(2, Messages.Count)
+        Assert.Equal("Update Bond LCD NCD Done.", Messages.Last())
     End Sub
 End Class

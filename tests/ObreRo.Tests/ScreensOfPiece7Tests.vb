@@ -137,4 +137,265 @@ Public Class ScreensOfPiece7Tests
         OpenTab(bond, "Bond Analytics", Sub() Application.DoEvents())
         Assert.Empty(Messages)
     End Sub
+
+    Private Shared Function ListedIn(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
+    End Function
+
+    ' PORTFOLIO > GST Client Wizard: New without a client code saves nothing and keeps the wizard
+    ' open; with one the client is saved and listed; Edit changes its contact person.
+    <Fact>
+    Public Sub GstClientWizardAddsAClientAndEditsIt()
+        SignIn()
+        Dim _uc As New ObreRo.UCGSTClient
+        Dim gstNo As String = "GC7-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim stayedOpen As Boolean = False
+        Dim afterNew As List(Of String) = Nothing, shownContact As String = Nothing
+        AppServer.Store.Table("aaAAAGSTClientSdf").Select("qClientCode = 'BNK01'").ToList().ForEach(Sub(r) r.Delete())
+        AppServer.Store.Table("aaAAAGSTClientSdf").AcceptChanges()
+        OpenTab(_uc, "GST Client List", Sub()
+                                            Dim grid = Find(Of ObreRo.GridUC)(_uc, "GridUC1")
+                                            WhenShown(Of ObreRo.FormGSTclientEdit)(Sub(f)
+                                                                                       Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtGSTNo").EditValue = gstNo
+                                                                                       Press(f, "BtnSave")
+                                                                                       stayedOpen = f.Visible
+                                                                                   End Sub)
+                                            grid._ToolBar.Items("BtnNew1").PerformClick()
+                                            WhenShown(Of ObreRo.FormGSTclientEdit)(Sub(f)
+                                                                                       Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbClientCode").SetMyValue("BNK01")
+                                                                                       Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtGSTNo").EditValue = gstNo
+                                                                                       Find(Of DevExpress.XtraEditors.ComboBoxEdit)(f, "txtClientType").EditValue = "Corporate"
+                                                                                       Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtContactPerson").EditValue = "Siti Aminah"
+                                                                                       Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtGSTRegoDate").DateTime = New Date(2025, 4, 1)
+                                                                                       Press(f, "BtnSave")
+                                                                                   End Sub)
+                                            grid._ToolBar.Items("BtnNew1").PerformClick()
+                                            afterNew = ListedIn(grid._Grid, "qClientCode")
+                                            grid._GridView.FocusedRowHandle = afterNew.IndexOf("BNK01")
+                                            WhenShown(Of ObreRo.FormGSTclientEdit)(Sub(f)
+                                                                                       shownContact = Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtContactPerson").Text
+                                                                                       Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtContactPerson").EditValue = "Lim Wei Ling"
+                                                                                       Press(f, "BtnSave")
+                                                                                   End Sub)
+                                            grid._ToolBar.Items("ToolStripButton3").PerformClick()
+                                        End Sub)
+        Assert.True(stayedOpen)
+        Assert.Contains("BNK01", afterNew)
+        Assert.Equal("Siti Aminah", shownContact)
+        Dim saved = StoreRows("aaAAAGSTClientSdf", "qClientCode = 'BNK01'")
+        Assert.Single(saved)
+        Assert.Equal(gstNo, CStr(saved(0)("GSTNo")))
+        Assert.Equal("Lim Wei Ling", CStr(saved(0)("ContactPerson")))
+        Assert.Equal(New Date(2025, 4, 1), CDate(saved(0)("GSTRegoDate")))
+    End Sub
+
+    ' PORTFOLIO > Equity Broker Exchange Fee: Delete with no row ticked asks for one; a ticked row
+    ' answered Yes is deleted on the server and leaves the list.
+    <Fact>
+    Public Sub BrokerExchangeFeeDeletesTheTickedRow()
+        SignIn()
+        Dim cp As String = "P7" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("aaEqtCPExchangeFeeRatePdf", "qCPCode", cp, "qExchgCode", "KLSE", "StampDuty", "SD01", "KeyInBy", "admin")
+        Dim _uc As New ObreRo.UcEQTBrokerExchangeFee
+        Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing, firstMessages As String() = Nothing
+        OpenTab(_uc, "EQT Broker Exchange Fee", Sub()
+                                                    Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridData")
+                                                    Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                    Dim bar = Find(Of ToolStrip)(_uc, "ToolStrip1")
+                                                    before = ListedIn(grid, "qCPCode")
+                                                    gv.ClearSelection()
+                                                    bar.Items("ToolStripButton4").PerformClick()
+                                                    firstMessages = Messages.ToArray()
+                                                    gv.SelectRow(before.IndexOf(cp))
+                                                    Answers.Enqueue(DialogResult.Yes)
+                                                    bar.Items("ToolStripButton4").PerformClick()
+                                                    after = ListedIn(grid, "qCPCode")
+                                                End Sub)
+        Assert.Equal({"Please select at least one row to delete."}, firstMessages)
+        Assert.Contains(cp, before)
+        Assert.DoesNotContain(cp, after)
+        Assert.Contains("BRK01", after)
+        Assert.Empty(StoreRows("aaEqtCPExchangeFeeRatePdf", "qCPCode = '" & cp & "'"))
+    End Sub
+
+    ' PORTFOLIO > Data Access Management: New gives a user a fund group (listed after), Remove takes
+    ' it off again; ticking Enable stores the DARFundGrp setting.
+    <Fact>
+    Public Sub DataAccessManagementAssignsAFundGroupToAUser()
+        SignIn()
+        AppServer.Store.Table("_User_UserFundGrp").Select("U_ID = 'newuser'").ToList().ForEach(Sub(r) r.Delete())
+        AppServer.Store.Table("_User_UserFundGrp").AcceptChanges()
+        Dim myUc As New ObreRo.UcUserFundGrpList
+        Dim listed As List(Of String) = Nothing, selectedInForm As List(Of String) = Nothing, afterRemove As List(Of String) = Nothing
+        Dim enabled As String = Nothing, disabled As String = Nothing
+        OpenTab(myUc, "Data Access Management", Sub()
+                                                   Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(myUc, "GridData")
+                                                   WhenShown(Of ObreRo.FormUserFundGrp)(Sub(f)
+                                                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbUser").SetMyValue("newuser")
+                                                                                            Dim groups = Find(Of DevExpress.XtraGrid.GridControl)(f, "GridFundGrp")
+                                                                                            CType(groups.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(groups, "qFundGrpCode").IndexOf("GRP02")
+                                                                                            Press(f, "BtnAdd")
+                                                                                            selectedInForm = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(f, "GridFundGrpSelected"), "qFundGrpCode")
+                                                                                        End Sub)
+                                                   Find(Of ToolStrip)(myUc, "ToolStripMain").Items("BtnNew").PerformClick()
+                                                   Dim rows = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)
+                                                   listed = rows.Where(Function(r) CStr(r("U_ID")) = "newuser").Select(Function(r) CStr(r("qFundGrpCode"))).ToList()
+                                                   WhenShown(Of ObreRo.FormUserFundGrp)(Sub(f)
+                                                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbUser").SetMyValue("newuser")
+                                                                                            Press(f, "BtnRemove")
+                                                                                            afterRemove = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(f, "GridFundGrpSelected"), "qFundGrpCode")
+                                                                                        End Sub)
+                                                   Find(Of ToolStrip)(myUc, "ToolStripMain").Items("BtnNew").PerformClick()
+                                                   Dim chk = Find(Of DevExpress.XtraEditors.CheckEdit)(myUc, "ChkEnable")
+                                                   chk.Checked = True
+                                                   enabled = CStr(StoreRows("_Setting", "S_Name = 'DARFundGrp'")(0)("S_Value"))
+                                                   chk.Checked = False
+                                                   disabled = CStr(StoreRows("_Setting", "S_Name = 'DARFundGrp'")(0)("S_Value"))
+                                               End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"GRP02"}, selectedInForm)
+        Assert.Equal({"GRP02"}, listed)
+        Assert.Empty(afterRemove)
+        Assert.Empty(StoreRows("_User_UserFundGrp", "U_ID = 'newuser'"))
+        Assert.Equal("True", enabled)
+        Assert.Equal("False", disabled)
+    End Sub
+
+    ' PORTFOLIO > Budget Wizard: New without a budget code saves nothing; a full entry is saved and
+    ' listed; Edit changes its value; Delete answered Yes removes it from the server and the list.
+    <Fact>
+    Public Sub BudgetWizardAddsEditsAndDeletesABudget()
+        SignIn()
+        Dim code As String = "B7" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim _uc As New ObreRo.UCRPBudgetWiz
+        Dim stayedOpen As Boolean = False, afterNew As List(Of String) = Nothing, shownValue As String = Nothing
+        Dim editedValue As Decimal = 0, afterDelete As List(Of String) = Nothing
+        OpenTab(_uc, "Budget Entry Screen", Sub()
+                                                Dim grid = Find(Of ObreRo.GridUC)(_uc, "GridUC1")
+                                                WhenShown(Of ObreRo.FormRPBudgetWiz)(Sub(f)
+                                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtYear").EditValue = "2027"
+                                                                                         Press(f, "BtnSave")
+                                                                                         stayedOpen = f.Visible
+                                                                                     End Sub)
+                                                grid._ToolBar.Items("BtnNew1").PerformClick()
+                                                WhenShown(Of ObreRo.FormRPBudgetWiz)(Sub(f)
+                                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtBudgetCode").EditValue = code
+                                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtYear").EditValue = "2027"
+                                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtGroupTitle").EditValue = "Operating"
+                                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbCurrency").SetMyValue("USD")
+                                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbAssetClass").SetMyValue("BND")
+                                                                                         Find(Of RichTextBox)(f, "txtDesc").Text = "Bond desk travel"
+                                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtValue").EditValue = "125000.50"
+                                                                                         Press(f, "BtnSave")
+                                                                                     End Sub)
+                                                grid._ToolBar.Items("BtnNew1").PerformClick()
+                                                afterNew = ListedIn(grid._Grid, "qBudgetCode")
+                                                grid._GridView.FocusedRowHandle = afterNew.IndexOf(code)
+                                                WhenShown(Of ObreRo.FormRPBudgetWiz)(Sub(f)
+                                                                                         shownValue = Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtValue").Text
+                                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtValue").EditValue = 99000D
+                                                                                         Press(f, "BtnSave")
+                                                                                     End Sub)
+                                                grid._ToolBar.Items("ToolStripButton3").PerformClick()
+                                                editedValue = CDec(StoreRows("_Budget", "qBudgetCode = '" & code & "'")(0)("Value"))
+                                                grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qBudgetCode").IndexOf(code)
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                grid._ToolBar.Items("ToolStripButton4").PerformClick()
+                                                afterDelete = ListedIn(grid._Grid, "qBudgetCode")
+                                            End Sub)
+        Assert.True(stayedOpen)
+        Assert.Contains(code, afterNew)
+        Assert.Equal(125000.5D, CDec(shownValue))
+        Assert.Equal(99000D, editedValue)
+        Assert.DoesNotContain(code, afterDelete)
+        Assert.Contains("BUDGET01", afterDelete)
+        Assert.Empty(StoreRows("_Budget", "qBudgetCode = '" & code & "'"))
+    End Sub
+
+    ' PORTFOLIO > Impure Ratio: a fund picked lists its stored ratios in percent; Add To Grid stores
+    ' a stock for the fund and lists it; the same stock again is refused.
+    <Fact>
+    Public Sub ImpureRatioListsAFundsRatiosAndAddsAStock()
+        SignIn()
+        AppServer.Store.Insert("ImpRatio", "qFundCode", "FUND04", "qStockCode", "5347", "ImpureRatio", "0.25")
+        Dim frmImpureRatio As New ObreRo.FormImpureRatio("", "Setting")
+        Dim loaded As DataRow() = Nothing, added As List(Of String) = Nothing, again As String() = Nothing
+        OpenDialog(frmImpureRatio, Sub()
+                                       Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(frmImpureRatio, "cmbFundCode")
+                                       Dim stock = Find(Of FendarenControls.FendarenLookUpEdit)(frmImpureRatio, "cmbStockCode")
+                                       Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(frmImpureRatio, "GridControl1")
+                                       fund.Focus()
+                                       fund.SetMyValue("FUND04")
+                                       stock.Focus()
+                                       Application.DoEvents()
+                                       loaded = CType(grid.DataSource, DataTable).Select()
+                                       stock.SetMyValue("1155")
+                                       Press(frmImpureRatio, "btnSaveToGrid")
+                                       added = ListedIn(grid, "qStockCode")
+                                       Press(frmImpureRatio, "btnSaveToGrid")
+                                       again = Messages.ToArray()
+                                   End Sub)
+        Assert.Single(loaded)
+        Assert.Equal("5347", CStr(loaded(0)("qStockCode")))
+        Assert.Equal(25.0, CDbl(loaded(0)("ImpRatio")), 6)
+        Assert.Equal({"5347", "1155"}, added)
+        Assert.Equal({"Security Code 1155 Already Exist, please select another Code"}, again)
+        Assert.Single(StoreRows("ImpRatio", "qFundCode = 'FUND04' AND qStockCode = '1155'"))
+    End Sub
+
+    ' SBL > SBL Holding View: opens on all funds and securities; a fund, then a security picked
+    ' narrows the holdings listed; back to all funds lists the security's holders.
+    <Fact>
+    Public Sub SblHoldingViewListsTheHoldingsOfTheChosenFundAndSecurity()
+        SignIn()
+        Dim _uc As New ObreRo.UcRSBLHoldingView
+        Dim all As List(Of String) = Nothing, ofFund As List(Of String) = Nothing, ofFundAndStock As List(Of String) = Nothing, ofStock As List(Of String) = Nothing
+        Dim available As Decimal = 0
+        OpenTab(_uc, "SBL Holding View", Sub()
+                                             Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridData")
+                                             Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode")
+                                             Dim stock = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbSecCode")
+                                             all = ListedIn(grid, "qFundCode")
+                                             fund.SetMyValue("FUND01")
+                                             ofFund = ListedIn(grid, "qStockCode")
+                                             available = CDec(CType(grid.DataSource, DataTable).Rows(0)("AvailableForLend"))
+                                             stock.SetMyValue("5347")
+                                             ofFundAndStock = ListedIn(grid, "qStockCode")
+                                             fund.SetMyValue("ALL")
+                                             ofStock = ListedIn(grid, "qFundCode")
+                                         End Sub)
+        Assert.Empty(Messages)
+        Assert.Contains("FUND01", all)
+        Assert.Contains("FUND02", all)
+        Assert.Equal({"1155"}, ofFund)
+        Assert.Equal(150000D, available)
+        Assert.Empty(ofFundAndStock)
+        Assert.Equal({"FUND02"}, ofStock)
+    End Sub
+
+    ' DERIVATIVE > Currency Forward / Linked Note / Dual Currency Investment and FOREX > Forex
+    ' confirmations: each button's type, set before the tab opens, puts its own report in the viewer,
+    ' with the signed-in user as its first parameter.
+    <Theory>
+    <InlineData("DCF", "Currency Forward Confirmation", "crListingCurrencyFwdFO")>
+    <InlineData("DLN", "Linked Note Confirmation", "crLNListingFO")>
+    <InlineData("DCI", "DCI Confirmation", "crDCIListingFO")>
+    <InlineData("FRXFO", "Forex Trade Confirmation", "crFRXFOListing")>
+    Public Sub ConfirmationScreenShowsTheReportOfItsType(ByVal type As String, ByVal title As String, ByVal report As String)
+        SignIn()
+        Dim _uc As Control
+        If type = "FRXFO" Then
+            _uc = New ObreRo.UcRFPrintConfirmation
+            ObreRo.UcRFPrintConfirmation.SetFRXRptType(type)
+        Else
+            _uc = New ObreRo.UcRDPrintConfirmation
+            ObreRo.UcRDPrintConfirmation.SetDerType(type)
+        End If
+        Dim source As Object = Nothing
+        OpenTab(_uc, title, Sub() source = CType(AllControls(_uc).First(Function(c) c.Name = "CrystalReportViewer"), Object).ReportSource)
+        Assert.Empty(Messages)
+        Assert.EndsWith(report, CStr(source.Name))
+        Assert.EndsWith(report & ".rpt", CStr(source.FilePath))
+        Assert.Equal("admin", CStr(source.ParameterFields.Item(0).CurrentValues.ToString()))
+    End Sub
 End Class

@@ -220,6 +220,242 @@ Public Class ScreensOfPiece8Tests
                                           End Sub)
     End Sub
 
+    ' ---- Cash: pool fund ----
+
+    <Fact>
+    Public Sub CashPoolFundTotalsTheComponentsAndCapsASaleAtTheHolding()
+        SignIn()
+        Dim ucTemp As New UcRCCashPoolFund
+        Tab(ucTemp, "Cash Pool Fund", Sub()
+                                          Press(ucTemp, "btnLoad")
+                                          ' First pool fund FUND01 (price 1.25, MYR): its two MYR components hold
+                                          ' 10,000 + 5,000 - 2,000 and 20,000 + 0 - 4,000 of cash.
+                                          Assert.Equal("FUND01", Find(Of Control)(ucTemp, "lcFundCode").Text)
+                                          Assert.Equal("29,000.00", Find(Of Control)(ucTemp, "lcCashAvailable").Text)
+                                          Assert.Equal("23,200.0000", Find(Of Control)(ucTemp, "lcUnit").Text)
+                                          Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(ucTemp, "gcFund").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                          ' Buying 100 units costs 125.00; the totals are counted again.
+                                          view.SetRowCellValue(0, "Unit", 100D)
+                                          Assert.Equal(125D, CDec(view.GetRowCellValue(0, "Amount")))
+                                          Assert.Equal("12,900.0000", Find(Of Control)(ucTemp, "lcUnit").Text)
+                                          ' Selling 100 units (125.00) against a holding of 2.00 is refused and cut to the holding.
+                                          view.SetRowCellValue(1, "Unit", -100D)
+                                          Assert.Contains("Cannot sell more than Holding!", Messages)
+                                          Assert.Equal(-1.6D, CDec(view.GetRowCellValue(1, "Unit")))
+                                          Assert.Equal(-2D, CDec(view.GetRowCellValue(1, "Amount")))
+                                          Answers.Enqueue(DialogResult.OK)
+                                          Press(ucTemp, "btnUpload")
+                                          Assert.Contains("Done!", Messages)
+                                      End Sub)
+    End Sub
+
+    ' ---- Portfolio: Xenos integration ----
+
+    <Fact>
+    Public Sub XenosListsImportExceptionsAndSavesTheSignFixes()
+        SignIn()
+        Dim ucTemp As New UcXenos
+        Tab(ucTemp, "Xenos Integration", Sub()
+                                             Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridException")
+                                             Assert.Contains("XTR8001", Column(grid, "qUniqueRef"))
+                                             Press(ucTemp, "BtnSaveFixes")
+                                             Assert.Contains("Fixes on Exception Saved. Please Proceed with Batch Processing", Messages)
+                                         End Sub)
+        ' A bond purchase stored with a positive gross proceed and negative units is saved with the signs turned.
+        Dim stored As DataRow = StoreRows("FoAAATransactionTrn").Single(Function(r) Convert.ToString(r("qUniqueRef")) = "XTR8001")
+        Assert.Equal(-5000D, Convert.ToDecimal(stored("GrossProceed")))
+        Assert.Equal(-5010D, Convert.ToDecimal(stored("NetProceed")))
+        Assert.Equal(500D, Convert.ToDecimal(stored("UnitFaceValue")))
+    End Sub
+
+    ' ---- Agency: month end ----
+
+    <Fact>
+    Public Sub MonthEndAgentProcessRefusesAnotherDateThenRunsTheSteps()
+        SignIn()
+        Dim closeDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetWeekDay(FendarenServiceRef.FendarenServices.UtilityService.GetAgencyCurrCloseDate(), 0)
+        Dim ucTemp As New UcRAGAgentProcess
+        Tab(ucTemp, "Month End Agent Process", Sub()
+                                                   Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
+                                                   Assert.Equal(New String() {"Pending"}, Column(grid, "col_Message").ToArray())
+                                                   ' A close still open on another date is refused.
+                                                   Find(Of BaseEdit)(ucTemp, "dtEndOfMonth").EditValue = closeDate.AddDays(-3)
+                                                   Press(ucTemp, "BtnStart")
+                                                   Assert.Contains(closeDate.ToString("dd-MMM-yyyy") & " closing not complete! Please complete all the End of Month Processes for " & closeDate.ToString("dd-MMM-yyyy") & "!", Messages)
+                                                   Assert.Equal(New String() {"Pending"}, Column(grid, "col_Message").ToArray())
+                                                   Find(Of BaseEdit)(ucTemp, "dtEndOfMonth").EditValue = closeDate
+                                                   Press(ucTemp, "BtnStart")
+                                                   Assert.Contains("Month End Batch Process Completed", Messages)
+                                                   Assert.Equal(New String() {"100% Completed"}, Column(grid, "col_Message").ToArray())
+                                               End Sub)
+    End Sub
+
+    ' ---- Report: DX reports ----
+
+    <Fact>
+    Public Sub DxReportsListsTheReportTreeOfTheUser()
+        SignIn()
+        Dim ucTemp As New UcRRDxMain
+        Tab(ucTemp, "DX Report", Sub()
+                                     Dim tree As DevExpress.XtraTreeList.TreeList = Find(Of DevExpress.XtraTreeList.TreeList)(ucTemp, "TreeListDxReport")
+                                     Click(ucTemp, "btnRefresh")
+                                     Dim titles As List(Of String) = CType(tree.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("AWT_Title"))).ToList()
+                                     Assert.Contains("Daily Reports", titles)
+                                     Assert.Contains("Fund Holding", titles)
+                                 End Sub)
+    End Sub
+
+    ' ---- UTF: account view ----
+
+    <Fact>
+    Public Sub AccountViewListsAccountsWithHoldingsAndClientsAndFiltersByProductType()
+        SignIn()
+        Dim ucTemp As New UcUTFAccountView
+        Tab(ucTemp, "Account View Screen", Sub()
+                                               Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GCAccListing")
+                                               Dim accounts As DataTable = CType(grid.DataSource, DataTable)
+                                               Assert.Equal(New String() {"AV8001", "AV8002"}, Column(grid, "tagID").Where(Function(t) t.StartsWith("AV8")).ToArray())
+                                               Dim first As DataRow = accounts.Rows.Cast(Of DataRow).First(Function(r) Convert.ToString(r("tagID")) = "AV8001")
+                                               Assert.Equal(2, first.GetChildRows("BoAAAPositionMstHst").Length)
+                                               Assert.Equal("Ahmad", Convert.ToString(first.GetChildRows("Client").Single()("Firstname")))
+                                               Find(Of Control)(ucTemp, "CmbProductType").Text = "BOND"
+                                               Press(ucTemp, "BtnSearch")
+                                               Assert.Equal(New String() {"AV8002"}, Column(grid, "tagID").ToArray())
+                                           End Sub)
+    End Sub
+
+    ' ---- Agency: rolling process ----
+
+    <Fact>
+    Public Sub RollProcessRefusesAnEmptyAgentThenRollsTheMonth()
+        SignIn()
+        Dim ucTemp As New UcRAGRollProcess
+        Tab(ucTemp, "Roll Process", Sub()
+                                        Dim startDate As Date = CDate(Find(Of BaseEdit)(ucTemp, "dtpStartDate").EditValue)
+                                        ' Monthly roll with no agent chosen: its validation stops it.
+                                        Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "FUND01"
+                                        Press(ucTemp, "BtnProcess")
+                                        Assert.DoesNotContain("Done!", Messages)
+                                        Assert.Equal("0 %", Find(Of Control)(ucTemp, "LblPercent").Text)
+                                        Find(Of BaseEdit)(ucTemp, "cmbAgentCode").EditValue = "AGT01"
+                                        Press(ucTemp, "BtnProcess")
+                                        Assert.Contains("Done!", Messages)
+                                        Assert.Equal("100 %", Find(Of Control)(ucTemp, "LblPercent").Text)
+                                        Assert.Equal("Rolling Done from " & startDate.ToString("dd-MMM-yyyy") & "!", Find(Of Control)(ucTemp, "LblMsg").Text)
+                                    End Sub)
+    End Sub
+
+    ' ---- Portfolio: GL asset financial grouping ----
+
+    <Fact>
+    Public Sub GLAssetFinGroupingSavesTheLinksTickedForOneReportGroup()
+        SignIn()
+        Dim group As String = "G" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim ucTemp As New UCRPGLAssetFinGrpTag
+        Tab(ucTemp, "GL Asset Fin. Grouping", Sub()
+                                                  Click(ucTemp, "btnSaveAssetFinGrp")
+                                                  Assert.Contains("No changes to save.", Messages)
+                                                  ' Group and GL category 6: only the 6xxxxx codes, none linked to the new group yet
+                                                  ' (610000 - 001 is linked only in group P8OTHER).
+                                                  Find(Of BaseEdit)(ucTemp, "cmbFinGrp3").EditValue = group
+                                                  Find(Of BaseEdit)(ucTemp, "cmbGLCode").EditValue = "6"
+                                                  Dim grid As GridControl = Find(Of GridControl)(ucTemp, "gcGLAssetFinGrp")
+                                                  Dim codes As List(Of String) = Column(grid, "qGLCode")
+                                                  Assert.Contains("610000", codes)
+                                                  Assert.DoesNotContain("220000", codes)
+                                                  Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                  Assert.Equal("False", Column(grid, "001 - Equity")(codes.IndexOf("610000")))
+                                                  view.SetRowCellValue(codes.IndexOf("610000"), "001 - Equity", True)
+                                                  view.SetRowCellValue(codes.IndexOf("611000"), "000 - General", True)
+                                                  Click(ucTemp, "btnSaveAssetFinGrp")
+                                                  Assert.Contains("Changes saved successfully.", Messages)
+                                                  codes = Column(grid, "qGLCode")
+                                                  Assert.Equal("True", Column(grid, "001 - Equity")(codes.IndexOf("610000")))
+                                                  Assert.Equal("True", Column(grid, "000 - General")(codes.IndexOf("611000")))
+                                              End Sub)
+        Dim saved As String() = StoreRows("BoAAAGLAssetFinGrpSdf").Where(Function(r) Convert.ToString(r("qRptGrp3ID")) = group).Select(Function(r) Convert.ToString(r("qGLCode")) & "/" & Convert.ToString(r("qAssetAccType"))).OrderBy(Function(k) k).ToArray()
+        Assert.Equal(New String() {"610000/001", "611000/000"}, saved)
+    End Sub
+
+    ' ---- Portfolio: general file uploader ----
+
+    <Fact>
+    Public Sub GeneralFileUploaderRefusesAnEmptyListThenUploadsTheChosenFiles()
+        SignIn()
+        Dim stem As String = IO.Path.Combine(IO.Path.GetTempPath(), "P8" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        IO.File.WriteAllText(stem & "a.txt", "first file")
+        IO.File.WriteAllText(stem & "b.txt", "second file")
+        Dim frmTemp As New FormGeneralFileUploader
+        Dialog(frmTemp, Sub()
+                            Press(frmTemp, "BtnSave")
+                            Assert.Contains("Please select at least one file to upload", Messages)
+                            Find(Of BaseEdit)(frmTemp, "LookupFileOption").EditValue = "P8TEXT"
+                            ChooseFile(stem & "a.txt")
+                            Press(frmTemp, "BtnBrowse")
+                            ChooseFile(stem & "b.txt")
+                            Press(frmTemp, "BtnBrowse")
+                            Assert.Equal(2, Find(Of ListView)(frmTemp, "ListViewSelectedFiles").Items.Count)
+                            Answers.Enqueue(DialogResult.Yes)
+                            Press(frmTemp, "BtnSave")
+                            Assert.Contains("2 file(s) uploaded.", Messages)
+                        End Sub)
+        Assert.Equal("first file", Text.Encoding.UTF8.GetString(AppServer.Files.Read("P8TEXT", IO.Path.GetFileName(stem & "a.txt"))))
+        Assert.Equal("second file", Text.Encoding.UTF8.GetString(AppServer.Files.Read("P8TEXT", IO.Path.GetFileName(stem & "b.txt"))))
+    End Sub
+
+    ' ---- Portfolio / Bond: P2P notes (both ribbon buttons create the screen alike) ----
+
+    <Fact>
+    Public Sub P2PNotesListsTheFundsNotesRecomputesTheFeeAndProcessesTheTickedMaturities()
+        SignIn()
+        Dim ucTemp As New UcRPP2PNotesTran
+        Tab(ucTemp, "P2P Notes Transaction Screen", Sub()
+                                                        Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "P8P2P"
+                                                        Press(ucTemp, "btnSearch")
+                                                        Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridMst")
+                                                        Assert.Equal(New String() {"P8M001", "P8M002"}, Column(grid, "qMasterID").ToArray())
+                                                        Assert.Equal("82", Column(grid, "NetCalcProfitEdit")(0))
+                                                        ' A new gross profit of 200 at a service fee rate of 0.18 gives net 164 and fee 36.
+                                                        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                        view.SetRowCellValue(0, "GrossCalcProfitEdit", 200.0)
+                                                        Assert.Equal("164", Column(grid, "NetCalcProfitEdit")(0))
+                                                        Assert.Equal("36", Column(grid, "CalcServiceFeeEdit")(0))
+                                                        ' Nothing ticked: nothing is processed.
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(ucTemp, "btnProcessBI")
+                                                        Assert.Contains("No P2P Selected", Messages)
+                                                        Find(Of CheckEdit)(ucTemp, "chkSelectAll").Checked = True
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(ucTemp, "btnProcessBM")
+                                                        Assert.Contains("2 P2P transaction(s) processed.", Messages)
+                                                    End Sub)
+        Dim sent As DataRow = StoreRows("DTF").Last(Function(r) Convert.ToString(r("qMasterID")) = "P8M001")
+        Assert.Equal("BM", Convert.ToString(sent("qTrnCode")))
+        Assert.Equal(164D, Convert.ToDecimal(sent("NetCalcProfitEdit")))
+    End Sub
+
+    ' ---- Portfolio: accrual engine ----
+
+    <Fact>
+    Public Sub AccrualEngineGeneratesTheFundGroupsDailyFeesAndReportsNoneForAnUnknownGroup()
+        SignIn()
+        Dim ucTemp As New UCRPAccrualEngine
+        Tab(ucTemp, "Accrual Engine", Sub()
+                                          ' EOD accrual over three days for GRP01 (two funds) posts six records.
+                                          Find(Of ComboBoxEdit)(ucTemp, "cmbType").SelectedIndex = 1
+                                          Dim endDate As Date = CDate(Find(Of BaseEdit)(ucTemp, "dtpEndDate").EditValue).Date
+                                          Find(Of BaseEdit)(ucTemp, "dtpStartdate").EditValue = endDate.AddDays(-2)
+                                          Find(Of BaseEdit)(ucTemp, "cmbFundGrp").EditValue = "GRP01"
+                                          Answers.Enqueue(DialogResult.Yes)
+                                          Press(ucTemp, "btnGenerate")
+                                          Assert.Contains("Done. Total 6 record(s) generated! Please Roll Trial Balance from " & endDate.AddDays(-2).ToString("dd-MMM-yyyy") & "!", Messages)
+                                          Find(Of BaseEdit)(ucTemp, "cmbFundGrp").EditValue = "P8NOGRP"
+                                          Answers.Enqueue(DialogResult.Yes)
+                                          Press(ucTemp, "btnGenerate")
+                                          Assert.Contains("Generate Fund's Fees: No record found!", Messages)
+                                      End Sub)
+    End Sub
+
     ' ---- helpers ----
 
     Private Shared m_Failure As Exception

@@ -233,4 +233,208 @@ Public Class ScreensOfPiece9Tests
         Assert.True(CBool(stored(0)("ActionRequired")))
     End Sub
 
+    <Fact>
+    Public Sub AgentPairSpecialSavesEntitledAgentsOnlyWhenTheirSharesMakeAHundredPercentAndListsThem()
+        SignIn()
+        Dim UCRMpairSpecial As ObreRo.UcRAGAgentMasterSpecialSdf
+        UCRMpairSpecial = New ObreRo.UcRAGAgentMasterSpecialSdf
+        Dim category As String = "C9" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim entryMessages As String() = Nothing
+        Dim listed As DataTable = Nothing
+        OpenTab(UCRMpairSpecial, "Agent Pair Special",
+                Sub()
+                    WhenShown(Of ObreRo.FormRAGAgentMasterSpecialSdf)(
+                        Sub(entry)
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbCommAssetClass").SetMyValue("UTF")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbFundCommCat").SetMyValue(category)
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbBaseAgent").SetMyValue("AGT01")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbCalcBasis").SetMyValue("NAV")
+                            Find(Of CalcEdit)(entry, "calcAgencyRate").EditValue = 0.35
+                            For Each share In {Tuple.Create("AGT01", 0.6), Tuple.Create("AGT02", 0.3)}
+                                Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbEntitledAgent").SetMyValue(share.Item1)
+                                Find(Of CalcEdit)(entry, "CalcOvrRate").EditValue = share.Item2
+                                Press(entry, "btnAdd")
+                            Next
+                            ' 90% shared out: nothing is saved.
+                            Press(entry, "btnSave")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbEntitledAgent").SetMyValue("AGT91")
+                            Find(Of CalcEdit)(entry, "CalcOvrRate").EditValue = 0.1
+                            Press(entry, "btnAdd")
+                            Press(entry, "btnSave")
+                            entryMessages = Messages.ToArray()
+                        End Sub)
+                    PressTool(UCRMpairSpecial, "ToolStrip1", "BtnNew")
+                    listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCRMpairSpecial, "Grid_Data").DataSource, DataTable)
+                End Sub)
+        Assert.Equal(2, entryMessages.Length)
+        Assert.Equal("Total Agent's Sharing Rate NOT EQUAL to 100%. Please Check!", entryMessages(0))
+        Dim stored = FendarenServices.SDFCPService.GetMasterAgentSpecialByBaseAgent("AGT01", "UTF", category)
+        Assert.Equal({"AGT01", "AGT02", "AGT91"}, stored.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qAgentCode"))).OrderBy(Function(c) c).ToArray())
+        Assert.Equal(1D, stored.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("OverrideRate"))))
+        Assert.All(stored.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(0.35D, CDec(r("AgencySharingRate"))))
+        Assert.All(stored.Rows.Cast(Of DataRow), Sub(r) Assert.Equal("AGT01", CStr(r("qSubAgentCode"))))
+        ' Back on the list, the three shares are listed.
+        Assert.Equal(3, listed.Select("FundCommCat = '" & category & "'").Length)
+    End Sub
+
+    <Fact>
+    Public Sub ModelPortfolioListsTheModelsAndOpensTheFundsOfTheOneDoubleClicked()
+        SignIn()
+        Dim UCModelPortfolio As New ObreRo.UcUTFModelPortfolioMain
+        Dim overview As DataTable = Nothing
+        Dim title As String = Nothing
+        Dim funds As DataTable = Nothing
+        OpenTab(UCModelPortfolio, "Model Portfolio",
+                Sub()
+                    Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(UCModelPortfolio, "GridOrderSummary")
+                    overview = CType(grid.DataSource, DataTable)
+                    Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+                    view.FocusedRowHandle = view.GetRowHandle(overview.Rows.IndexOf(overview.Select("qStrategyCode = 'STRG91'")(0)))
+                    WhenShown(Of ObreRo.FormUTFMPFundList)(
+                        Sub(fundList)
+                            title = Find(Of LabelControl)(fundList, "LblMP").Text
+                            funds = CType(Find(Of DevExpress.XtraGrid.GridControl)(fundList, "GridMPFundList").DataSource, DataTable)
+                        End Sub)
+                    DoubleClickGrid(grid)
+                End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal("Balanced Growth 91", CStr(overview.Select("qStrategyCode = 'STRG91'")(0)("StrategyName")))
+        Assert.Equal(1, overview.Select("qStrategyCode = 'STRG92'").Length)
+        Assert.Equal("Model: STRG91 - Balanced Growth 91", title)
+        Assert.Equal({"FUND01", "FUND02"}, funds.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).OrderBy(Function(c) c).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub CommissionEntryListsTheSourcesTransactionsOfTheDatesAndSavesAnAmountChanged()
+        SignIn()
+        Dim UCComEntry As New ObreRo.UcRAGCommissionEntry
+        Dim refusedMessages As String() = Nothing
+        Dim listed As DataTable = Nothing
+        Dim relisted As DataTable = Nothing
+        OpenTab(UCComEntry, "Commission Entry Screen",
+                Sub()
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UCComEntry, "CmbSource").EditValue = "ADHOC9"
+                    ' The start date may not be after the end date.
+                    Find(Of DateEdit)(UCComEntry, "StartDateEdit").EditValue = New Date(2031, 3, 31)
+                    Find(Of DateEdit)(UCComEntry, "EndDateEdit").EditValue = New Date(2031, 3, 1)
+                    Press(UCComEntry, "SearchBtn")
+                    refusedMessages = Messages.ToArray()
+                    Find(Of DateEdit)(UCComEntry, "StartDateEdit").EditValue = New Date(2031, 3, 1)
+                    Find(Of DateEdit)(UCComEntry, "EndDateEdit").EditValue = New Date(2031, 3, 31)
+                    Press(UCComEntry, "SearchBtn")
+                    listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
+                    listed.Select("TrnID = 'CM902'")(0)("CommAmt") = 95.5
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UCComEntry, "BtnSave")
+                    relisted = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
+                End Sub)
+        Assert.Equal({"Start date cannot be later than the end date."}, refusedMessages)
+        Assert.Equal({"CM901", "CM902"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
+        Assert.Contains("Changes Saved.", Messages)
+        Assert.Equal(95.5D, CDec(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = 'CM902'")(0)("CommAmt")))
+        Assert.Equal(150D, CDec(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = 'CM901'")(0)("CommAmt")))
+        ' After saving, the screen lists the transactions again from the server, the new amount among them.
+        Assert.Equal(95.5D, CDec(relisted.Select("TrnID = 'CM902'")(0)("CommAmt")))
+        Assert.Equal(2, relisted.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PrincipalWizardListsThePrincipalsAndOpensTheOneChosenForEditing()
+        SignIn()
+        Dim pcWizard As New ObreRo.UCPrincipalList
+        Dim listed As DataTable = Nothing
+        Dim principalShown As String = Nothing
+        Dim surnameShown As String = Nothing
+        OpenTab(pcWizard, "Principal Wizard",
+                Sub()
+                    Dim grid = Find(Of ObreRo.GridUC)(pcWizard, "GridUC1")
+                    listed = CType(grid._Grid.DataSource, DataTable)
+                    grid._GridView.FocusedRowHandle = grid._GridView.GetRowHandle(listed.Rows.IndexOf(listed.Select("Principal = 'P0901'")(0)))
+                    WhenShown(Of ObreRo.FormFundPrincipal)(
+                        Sub(principal)
+                            principalShown = Find(Of TextEdit)(principal, "TxtPrincipal").Text
+                            surnameShown = Find(Of TextEdit)(principal, "TxtSurname").Text
+                        End Sub)
+                    PressTool(grid, "ToolStripMain", "ToolStripButton3")
+                End Sub)
+        Assert.Equal(AppServer.Store.Table("aaAAAAmlaPrincipalSdf").Rows.Count, listed.Rows.Count)
+        Assert.Equal("Individual", CStr(listed.Select("Principal = 'P0901'")(0)("PrincipalType")))
+        Assert.Empty(Messages)
+        Assert.Equal("P0901", principalShown)
+        Assert.Equal("Wong", surnameShown)
+    End Sub
+
+    <Fact>
+    Public Sub UtfAdHocProcessReportsTheReimportPeriodAndTheReUnitisedStock()
+        SignIn()
+        Dim UCRSPSetting As New ObreRo.UcUTFAdHocProcess
+        Dim bizDate As Date = FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Dim reimported As String = Nothing
+        Dim reUnitised As String = Nothing
+        OpenTab(UCRSPSetting, "UTF Ad Hoc Process",
+                Sub()
+                    Find(Of ComboBoxEdit)(UCRSPSetting, "CmbTranType").SelectedIndex = 0
+                    Find(Of DateEdit)(UCRSPSetting, "dtpAccDate").EditValue = bizDate.AddDays(-3)
+                    Press(UCRSPSetting, "BtnProcess")
+                    reimported = Find(Of LabelControl)(UCRSPSetting, "LblMsg").Text
+                    Find(Of ComboBoxEdit)(UCRSPSetting, "CmbTranType").SelectedIndex = 1
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UCRSPSetting, "cmbStockCode").SetMyValue("UTF001")
+                    Find(Of DateEdit)(UCRSPSetting, "dtpAccDate").EditValue = bizDate.AddDays(-1)
+                    Press(UCRSPSetting, "BtnProcess")
+                    reUnitised = Find(Of LabelControl)(UCRSPSetting, "LblMsg").Text
+                End Sub)
+        Assert.Equal({"Done", "Done"}, Messages.ToArray())
+        Assert.Equal("Import Done from " & bizDate.AddDays(-3).ToString("dd-MMM-yyyy") & " to " & bizDate.ToString("dd-MMM-yyyy") & "!", reimported)
+        Assert.Equal("Re-Unitisatin Process Done for UTF Stock Code: UTF001 on " & bizDate.AddDays(-1).ToString("dd-MMM-yyyy") & "!", reUnitised)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeAgentByPortfolioGivesThePrincipalsSingleFundsTheNewAgentFromTheEffectiveDate()
+        SignIn()
+        Dim FrmRuTransfer As New ObreRo.FormFundChangeAgent
+        Dim effective As Date = UniqueDate()
+        Dim joint As DataTable = Nothing
+        Dim singles As DataTable = Nothing
+        Dim blockedMessages As Integer = -1
+        Dim afterSave As Object = "not read"
+        Dim relisted As DataTable = Nothing
+        OpenDialog(FrmRuTransfer,
+                   Sub()
+                       Find(Of FendarenControls.FendarenLookUpEdit)(FrmRuTransfer, "cmbPrincipalCode").SetMyValue("P0901")
+                       Find(Of RadioGroup)(FrmRuTransfer, "rgAccType").SelectedIndex = 1
+                       Press(FrmRuTransfer, "btnSearch")
+                       joint = CType(Find(Of DevExpress.XtraGrid.GridControl)(FrmRuTransfer, "gcFundList").DataSource, DataTable)
+                       Find(Of RadioGroup)(FrmRuTransfer, "rgAccType").SelectedIndex = 0
+                       Press(FrmRuTransfer, "btnSearch")
+                       singles = CType(Find(Of DevExpress.XtraGrid.GridControl)(FrmRuTransfer, "gcFundList").DataSource, DataTable)
+                       ' The new agent is required: nothing is processed without it.
+                       Press(FrmRuTransfer, "BtnSave")
+                       blockedMessages = Messages.Count
+                       Find(Of FendarenControls.FendarenLookUpEdit)(FrmRuTransfer, "cmbAgentTo").SetMyValue("AGT91")
+                       Find(Of DateEdit)(FrmRuTransfer, "dtpEffectiveDate").EditValue = effective
+                       Press(FrmRuTransfer, "BtnSave")
+                       afterSave = Find(Of DevExpress.XtraGrid.GridControl)(FrmRuTransfer, "gcFundList").DataSource
+                       Find(Of FendarenControls.FendarenLookUpEdit)(FrmRuTransfer, "cmbPrincipalCode").SetMyValue("P0901")
+                       Press(FrmRuTransfer, "btnSearch")
+                       relisted = CType(Find(Of DevExpress.XtraGrid.GridControl)(FrmRuTransfer, "gcFundList").DataSource, DataTable)
+                   End Sub)
+        Assert.Equal({"FUND93"}, joint.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).ToArray())
+        Assert.Equal({"FUND91", "FUND92"}, singles.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).OrderBy(Function(c) c).ToArray())
+        Assert.Equal(0, blockedMessages)
+        Assert.Equal({"Process Done!"}, Messages.ToArray())
+        ' After the process the entry is cleared; searching again lists the funds with their new agent.
+        Assert.Null(afterSave)
+        Assert.All(relisted.Rows.Cast(Of DataRow), Sub(r) Assert.Equal("AGT91", CStr(r("AgentCode"))))
+        Assert.All(relisted.Rows.Cast(Of DataRow), Sub(r) Assert.Equal("Nurul Huda", CStr(r("AgentName"))))
+        Assert.Equal(1, FendarenServices.SDFCPService.GetAgentFundDataByDateGreaterNFund("FUND91", effective.AddDays(-1)).Rows.Count)
+        Assert.Equal("AGT02", FendarenServices.SDFTranService.GetFundListByPrincipalNType("P0901", "JOINT")(0).AgentCode)
+    End Sub
+
+    ''' <summary>Double-clicks the grid's rows as the user would.</summary>
+    Private Shared Sub DoubleClickGrid(ByVal grid As DevExpress.XtraGrid.GridControl)
+        Dim rows As Control = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
+    End Sub
+
+
 End Class

@@ -68,7 +68,7 @@ Namespace RS_CashService
             Return Channel.ExecuteProposeDeal(PlacementDT)
         End Function
 
-        Public Function executeQuickCashAdjustment(ByVal qMasterID As String, ByVal PurchaseYTM As Integer, ByVal AccDate As Date, ByVal MaturityDate As Date, ByRef errMsg As String) As Boolean Implements ICashService.executeQuickCashAdjustment
+        Public Function executeQuickCashAdjustment(ByVal qMasterID As String, ByVal PurchaseYTM As Double, ByVal AccDate As Date, ByVal MaturityDate As Date, ByRef errMsg As String) As Boolean Implements ICashService.executeQuickCashAdjustment
             Return Channel.executeQuickCashAdjustment(qMasterID, PurchaseYTM, AccDate, MaturityDate, errMsg)
         End Function
 

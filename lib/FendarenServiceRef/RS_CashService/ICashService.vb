@@ -34,7 +34,7 @@ Namespace RS_CashService
         <OperationContract()>
         Function ExecuteProposeDeal(ByVal PlacementDT As DsProCshFo.FoCshProposeTrnDataTable) As Boolean
         <OperationContract()>
-        Function executeQuickCashAdjustment(ByVal qMasterID As String, ByVal PurchaseYTM As Integer, ByVal AccDate As Date, ByVal MaturityDate As Date, ByRef errMsg As String) As Boolean
+        Function executeQuickCashAdjustment(ByVal qMasterID As String, ByVal PurchaseYTM As Double, ByVal AccDate As Date, ByVal MaturityDate As Date, ByRef errMsg As String) As Boolean
         <OperationContract()>
         Function GetAllFoCash() As DsProCshFo.sp_GetPlacementandProposeDealDataTable
         <OperationContract()>

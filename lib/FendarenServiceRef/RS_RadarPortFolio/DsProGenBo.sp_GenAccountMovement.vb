@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of sp_GenAccountMovementRow)
 
             Public Sub New()
-                MyBase.New("sp_GenAccountMovement", "AmountCR", GetType(String), "AmountDR", GetType(String), "AssetCodeDescription", GetType(String), "Balance", GetType(Decimal), "CalBal", GetType(String), "GLCode", GetType(String), "GLDesc", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "Total", GetType(String), "TranDesc", GetType(String), "TrnDate", GetType(DateTime))
+                MyBase.New("sp_GenAccountMovement", "AmountCR", GetType(Decimal), "AmountDR", GetType(Decimal), "AssetCodeDescription", GetType(String), "GLCode", GetType(String), "GLDesc", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "Total", GetType(String), "TranDesc", GetType(String), "TrnDate", GetType(DateTime))
             End Sub
 
             Public Function Newsp_GenAccountMovementRow() As sp_GenAccountMovementRow

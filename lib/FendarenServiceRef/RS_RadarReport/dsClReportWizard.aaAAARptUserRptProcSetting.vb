@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of aaAAARptUserRptProcSettingRow)
 
             Public Sub New()
-                MyBase.New("aaAAARptUserRptProcSetting", "AutoValue", GetType(Decimal), "CaptionValue", GetType(Decimal), "DefValue", GetType(Decimal), "FileType", GetType(String), "Param", GetType(String), "Template", GetType(String), "TemplatePath", GetType(String), "Type", GetType(String), "qProcName", GetType(String), "vaExternalLink", GetType(String))
+                MyBase.New("aaAAARptUserRptProcSetting", "AutoValue", GetType(String), "CaptionValue", GetType(String), "DefValue", GetType(String), "FileType", GetType(String), "Param", GetType(String), "Template", GetType(String), "TemplatePath", GetType(String), "Type", GetType(String), "qProcName", GetType(String), "vaExternalLink", GetType(String))
             End Sub
 
             Public Function NewaaAAARptUserRptProcSettingRow() As aaAAARptUserRptProcSettingRow
@@ -21,29 +21,29 @@ Namespace RS_RadarReport
                 MyBase.New(builder)
             End Sub
 
-            Public Property AutoValue As Decimal
+            Public Property AutoValue As String
                 Get
-                    Return GetValue(Of Decimal)("AutoValue")
+                    Return GetValue(Of String)("AutoValue")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("AutoValue") = value
                 End Set
             End Property
 
-            Public Property CaptionValue As Decimal
+            Public Property CaptionValue As String
                 Get
-                    Return GetValue(Of Decimal)("CaptionValue")
+                    Return GetValue(Of String)("CaptionValue")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("CaptionValue") = value
                 End Set
             End Property
 
-            Public Property DefValue As Decimal
+            Public Property DefValue As String
                 Get
-                    Return GetValue(Of Decimal)("DefValue")
+                    Return GetValue(Of String)("DefValue")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("DefValue") = value
                 End Set
             End Property

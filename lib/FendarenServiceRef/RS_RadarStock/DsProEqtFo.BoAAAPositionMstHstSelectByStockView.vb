@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of BoAAAPositionMstHstSelectByStockViewRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionMstHstSelectByStockView", "AveragePriceSC", GetType(Double), "AvgCost", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Double), "FundCurrency", GetType(String), "FundName", GetType(String), "MarketValueFC", GetType(Decimal), "MarketValueSC", GetType(Double), "PriceCurr", GetType(Double), "qFundCode", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Double), "AccruedInterest", GetType(Decimal), "MVP", GetType(String), "NAV", GetType(Decimal), "PVBP", GetType(String), "PurchaseYTM", GetType(Decimal), "SBLUnit", GetType(Decimal), "Tenor", GetType(String), "UnGnLP", GetType(String), "ValueYTM", GetType(Decimal))
+                MyBase.New("BoAAAPositionMstHstSelectByStockView", "AveragePriceSC", GetType(Double), "AvgCost", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Double), "FundCurrency", GetType(String), "FundName", GetType(String), "MarketValueFC", GetType(Decimal), "MarketValueSC", GetType(Double), "PriceCurr", GetType(Double), "qFundCode", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Double), "AccruedInterest", GetType(Decimal), "PVBP", GetType(String), "PurchaseYTM", GetType(Decimal), "Tenor", GetType(String), "ValueYTM", GetType(Decimal))
             End Sub
 
             Public Function NewBoAAAPositionMstHstSelectByStockViewRow() As BoAAAPositionMstHstSelectByStockViewRow

@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of sp_FoEqtHoldingMst_BrokerViewRow)
 
             Public Sub New()
-                MyBase.New("sp_FoEqtHoldingMst_BrokerView", "AsPerCDS", GetType(String), "CPName", GetType(String), "Checking", GetType(String), "FundName", GetType(String), "StockName", GetType(String), "Unit", GetType(Decimal), "Variances", GetType(String), "qAssetAccType", GetType(String), "qAssetAccTypeDesc", GetType(String), "qCDSAcc", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("sp_FoEqtHoldingMst_BrokerView", "CPName", GetType(String), "FundName", GetType(String), "StockName", GetType(String), "Unit", GetType(Decimal), "qAssetAccType", GetType(String), "qAssetAccTypeDesc", GetType(String), "qCDSAcc", GetType(String), "qCPCode", GetType(String), "qCompanyID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function Newsp_FoEqtHoldingMst_BrokerViewRow() As sp_FoEqtHoldingMst_BrokerViewRow

@@ -6,7 +6,7 @@ Namespace RS_SDFCP
             Inherits FendarenDataTable(Of aaAAAIssueSizeSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAAIssueSizeSdf", "HistoryDate", GetType(DateTime), "qStockCode", GetType(String))
+                MyBase.New("aaAAAIssueSizeSdf", "HistoryDate", GetType(DateTime), "qStockCode", GetType(String), "IssueSize", GetType(Decimal), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime))
                 SetPrimaryKey("HistoryDate", "qStockCode")
             End Sub
 

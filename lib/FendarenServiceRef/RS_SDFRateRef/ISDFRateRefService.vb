@@ -16,7 +16,7 @@ Namespace RS_SDFRateRef
         <OperationContract()>
         Sub GenSpeicalIndexByBatch(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable)
         <OperationContract()>
-        Function GetBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String) As dsSDFRateRef.aaAAARateBenchmarkSdfDataTable
+        Function GetBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String) As dsSDFRateRef.paaAAAFloatIndexRateSDFSelectDataTable
         <OperationContract()>
         Function GetClosePrice(ByVal StockCode As String) As Decimal
         <OperationContract()>

@@ -32,7 +32,7 @@ Namespace RS_SDFRateRef
             Channel.GenSpeicalIndexByBatch(DT)
         End Sub
 
-        Public Function GetBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String) As dsSDFRateRef.aaAAARateBenchmarkSdfDataTable Implements ISDFRateRefService.GetBenchMarkRate
+        Public Function GetBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String) As dsSDFRateRef.paaAAAFloatIndexRateSDFSelectDataTable Implements ISDFRateRefService.GetBenchMarkRate
             Return Channel.GetBenchMarkRate(DateValue, RateCode)
         End Function
 

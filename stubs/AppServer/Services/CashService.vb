@@ -66,8 +66,18 @@ Namespace Services
             Return True
         End Function
 
-        Public Function executeQuickCashAdjustment(ByVal qMasterID As String, ByVal PurchaseYTM As Integer, ByVal AccDate As Date, ByVal MaturityDate As Date, ByRef errMsg As String) As Boolean Implements ICashService.executeQuickCashAdjustment
+        Public Function executeQuickCashAdjustment(ByVal qMasterID As String, ByVal PurchaseYTM As Double, ByVal AccDate As Date, ByVal MaturityDate As Date, ByRef errMsg As String) As Boolean Implements ICashService.executeQuickCashAdjustment
+            ' The placement's rate and maturity are changed on its holding.
             errMsg = ""
+            Dim store As DataTable = Table("BoAAAPositionMstHst")
+            Dim holding As DataRow = store.Select().FirstOrDefault(Function(r) store.Columns.Contains("qMasterID") AndAlso Same(r("qMasterID"), qMasterID))
+            If holding Is Nothing Then
+                errMsg = "No holding " & qMasterID & "."
+                Return False
+            End If
+            holding("PurchaseYTM") = ToType(PurchaseYTM, store.Columns("PurchaseYTM").DataType)
+            holding("MaturityDate") = ToType(MaturityDate, store.Columns("MaturityDate").DataType)
+            store.AcceptChanges()
             Return True
         End Function
 
@@ -80,7 +90,13 @@ Namespace Services
         End Function
 
         Public Function GetCashCurrentHoldingByFundNTradeDate(ByVal fcode As String, ByVal adate As Date) As DataTable Implements ICashService.GetCashCurrentHoldingByFundNTradeDate
-            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+            ' The fund's cash placements (stock codes of the form TYPE*CCY*CP) not yet matured on the date.
+            ' The columns the screen adds of its own (cash type, counterparty, selection, accounting date) are not sent.
+            Dim result As DataTable = RowsWhere(Table("BoAAAPositionMstHst").Clone(), Function(r) Matches(r, {"qFundCode", If(fcode = "" OrElse fcode.Contains("%"), Nothing, fcode)}) AndAlso Text(r("qStockCode")).Split("*"c).Length = 3 AndAlso Not InRange(r, "MaturityDate", Date.MinValue, adate))
+            For Each added As String In {"qCshType", "Selection", "qCPCode", "AccDate"}
+                If result.Columns.Contains(added) Then result.Columns.Remove(added)
+            Next
+            Return result
         End Function
 
         ''' <summary>The cash flows of the stock currency (all currencies when none is given) and of the fund (a LIKE pattern).</summary>

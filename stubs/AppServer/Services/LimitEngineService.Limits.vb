@@ -78,7 +78,7 @@ Namespace Services
         End Function
 
         Public Function GetRadarAuditTrn(ByVal qCompanyID As String) As DsProGenBo._RadarAuditTrnDataTable Implements ILimitEngineService.GetRadarAuditTrn
-            Return Filtered(New DsProGenBo._RadarAuditTrnDataTable, "qCompanyID", qCompanyID)
+            Return WideRows(New DsProGenBo._RadarAuditTrnDataTable, "qCompanyID", qCompanyID)
         End Function
 
         Public Function GetSBLUnitLimitByFundStock(ByVal qFundCode As String, ByVal qStockCode As String) As Double Implements ILimitEngineService.GetSBLUnitLimitByFundStock

@@ -345,6 +345,7 @@ Namespace Services
         End Sub
 
         Public Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal p5 As String) Implements IProcessingService.UpdateBndLCDNCD
+            Upsert("aaBndSecurityPdf", 1, "qStockCode", StockCode, "LCD", LCD, "NCD", NCD)
         End Sub
 
         Public Sub UpdateInvestmentType(ByVal MasterId As String, ByVal Startdate As Date, ByVal Invtype As String, ByVal LabelCurrentInvtype As String) Implements IProcessingService.UpdateInvestmentType

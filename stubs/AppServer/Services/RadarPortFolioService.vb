@@ -107,7 +107,13 @@ Namespace Services
         End Function
 
         Public Function GetBoAAAPositionTrnCPListByTradeDate(ByVal DtTradedate As Date) As DsProGenBo.BoAAAPositionTrn_CPListByTradeDate_EQTSBLDataTable Implements IRadarPortFolioService.GetBoAAAPositionTrnCPListByTradeDate
-            Return ListRows(New DsProGenBo.BoAAAPositionTrn_CPListByTradeDate_EQTSBLDataTable)
+            ' The counterparties of the deals traded that day, each once, with their names.
+            Dim result As New DsProGenBo.BoAAAPositionTrn_CPListByTradeDate_EQTSBLDataTable
+            For Each cpCode As String In Table("BoAAAPositionTrn").Select().Where(Function(r) InRange(r, "TradeDate", DtTradedate, DtTradedate)).Select(Function(r) Text(r("qCPCode"))).Where(Function(c) Not String.IsNullOrEmpty(c)).Distinct()
+                result.Rows.Add(cpCode, Find("CPName", "aaAAACounterPartySdf", "qCPCode", cpCode))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetBoAAASSPIHstByDateStock(ByVal DtDate As Date, ByVal Stock As String) As DsProBndBo.BoAAASPPIHstDataTable Implements IRadarPortFolioService.GetBoAAASSPIHstByDateStock
@@ -119,7 +125,17 @@ Namespace Services
         End Function
 
         Public Function GetBonusFreezeTrnBYStockCode(ByVal FreezeStock As String) As DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable Implements IRadarPortFolioService.GetBonusFreezeTrnBYStockCode
-            Return ListRows(New DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable)
+            ' The holdings of the stock, each with the units frozen on it and since when.
+            Dim result As DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable = ListRows(New DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable, "qStockCode", KeyOrAll(FreezeStock))
+            For Each row As DataRow In result.Rows
+                Dim frozen As DataRow = Table("aaEqtBonusFreezeUnitTrn").Select().FirstOrDefault(Function(r) Same(r("qMasterID"), Text(row("qMasterID"))))
+                If frozen IsNot Nothing Then
+                    row("Freeze") = Text(frozen("FreezeUnit"))
+                    row("FreezeDate") = frozen("FreezeDate")
+                End If
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCollateralByFacilityID(ByVal qFacilityID As String) As DsProCshBo.BoCshCollateralMstTrnDataTable Implements IRadarPortFolioService.GetCollateralByFacilityID
@@ -230,7 +246,8 @@ Namespace Services
         End Function
 
         Public Function GetModelPortfolioFundList(ByVal Model As String) As DsProGenFo.ModelPortfolioFundListDataTable Implements IRadarPortFolioService.GetModelPortfolioFundList
-            Return ListRows(New DsProGenFo.ModelPortfolioFundListDataTable)
+            ' The funds of the model (strategy) asked for.
+            Return ListRows(New DsProGenFo.ModelPortfolioFundListDataTable, "qStrategyCode", KeyOrAll(Model))
         End Function
 
         Public Function GetModelPortfolioOverview() As DsProGenFo.ModelPortfolioOverviewDataTable Implements IRadarPortFolioService.GetModelPortfolioOverview
@@ -269,7 +286,14 @@ Namespace Services
         End Function
 
         Public Function GetSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetSettMasterDetails
-            Return ListRows(New dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable)
+            ' The settlements of the transaction given (its SettleID), or of the fund and stock.
+            Dim result As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable = ListRows(New dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable, "qFundCode", KeyOrAll(arg1))
+            Dim settleIDs As List(Of String) = GetTranSettMasterDetails(arg0, arg1, arg2, arg3).Rows.Cast(Of DataRow).Select(Function(r) Text(r("SettleID"))).ToList()
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not settleIDs.Contains(Text(row("qSettleID"))) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal arg4 As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetStock
@@ -289,7 +313,13 @@ Namespace Services
         End Function
 
         Public Function GetTranSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetTranSettMasterDetails
-            Return ListRows(New dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable)
+            ' The transactions not reversed of that ID, or of the fund and stock traded from that date on.
+            Dim result As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable = ListRows(New dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable, "qEventTrxID", KeyOrAll(arg0), "qFundCode", KeyOrAll(arg1), "qStockCode", KeyOrAll(arg2))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If (result.Columns.Contains("ReversalFlag") AndAlso Text(row("ReversalFlag")) = "1") OrElse Not InRange(row, "TradeDate", arg3, Date.MaxValue.AddDays(-1)) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUnReversedTrnByTradeDateandProductType(ByVal TranDate As Date, ByVal ProductType As String) As DsProGenBo.v_BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetUnReversedTrnByTradeDateandProductType
@@ -388,6 +418,15 @@ Namespace Services
         End Sub
 
         Public Sub TranReverse(ByVal qEventTrxID As String, ByVal RevDate As Date, ByVal TradeDate As Date) Implements IRadarPortFolioService.TranReverse
+            ' The transaction is marked reversed (it leaves the lists of those still open).
+            For Each tableName As String In {"BoAAAPositionTrn", "pBoAAAPositionTranSettMasterDetailSelect"}
+                If Not Table(tableName).Columns.Contains("qEventTrxID") Then Continue For
+                If Not Table(tableName).Columns.Contains("ReversalFlag") Then Table(tableName).Columns.Add("ReversalFlag", GetType(String))
+                For Each row As DataRow In Table(tableName).Select().Where(Function(r) Same(r("qEventTrxID"), qEventTrxID))
+                    row("ReversalFlag") = 1
+                Next
+                Table(tableName).AcceptChanges()
+            Next
         End Sub
 
         Public Sub Update_aaEqtFreezeTrnLog(ByVal dsFrzTrnLog As DsProEqtBo.aaEqtFreezeTrnLogDataTable) Implements IRadarPortFolioService.Update_aaEqtFreezeTrnLog
@@ -463,7 +502,31 @@ Namespace Services
         End Sub
 
         Public Function UpdateStockCode(ByVal OriginalStockCode As String, ByVal NewStockCode As String, ByVal UpdateBy As String, ByVal StockName As String, ByVal Description As String) As Integer Implements IRadarPortFolioService.UpdateStockCode
-            Return 0
+            ' The stock's own row takes the new code, name and description, and the rows kept under
+            ' the old code (prices, positions) follow it; 1 when done, 0 (nothing changed) when the
+            ' old code is unknown or the new one is taken already.
+            Dim security As DataTable = Table("aaAAASecuritySdf")
+            If Not security.Columns.Contains("qStockCode") Then Return 0
+            Dim found As DataRow() = security.Rows.Cast(Of DataRow).Where(Function(r) Same(r("qStockCode"), OriginalStockCode)).ToArray()
+            If found.Length = 0 OrElse security.Rows.Cast(Of DataRow).Any(Function(r) Same(r("qStockCode"), NewStockCode)) Then Return 0
+            For Each column As String In {"StockName", "Description", "KeyInBy", "KeyInDate"}
+                If Not security.Columns.Contains(column) Then security.Columns.Add(column, GetType(String))
+            Next
+            For Each row As DataRow In found
+                row("StockName") = StockName
+                row("Description") = Description
+                row("KeyInBy") = UpdateBy
+                row("KeyInDate") = ToType(Date.Now, security.Columns("KeyInDate").DataType)
+            Next
+            For Each held As String In {"aaAAASecuritySdf", "aaAAAPriceSdf", "BoAAAPositionTrn", "BoAAAPositionMst", "BoAAAPositionMstHst"}
+                Dim rows As DataTable = Table(held)
+                If Not rows.Columns.Contains("qStockCode") Then Continue For
+                For Each row As DataRow In rows.Rows.Cast(Of DataRow).Where(Function(r) Same(r("qStockCode"), OriginalStockCode)).ToArray()
+                    row("qStockCode") = NewStockCode
+                Next
+                rows.AcceptChanges()
+            Next
+            Return 1
         End Function
 
         Public Sub UpdateTmpFENNODEX_AIMS_TradeImport(ByVal DT As DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable) Implements IRadarPortFolioService.UpdateTmpFENNODEX_AIMS_TradeImport

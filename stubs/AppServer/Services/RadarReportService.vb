@@ -11,7 +11,7 @@ Namespace Services
         End Function
 
         Public Function GetProcSetting(ByVal cmbProcName As String) As dsClReportWizard.aaAAARptUserRptProcSettingDataTable Implements IRadarReportService.GetProcSetting
-            Return Rows(New dsClReportWizard.aaAAARptUserRptProcSettingDataTable)
+            Return Rows(New dsClReportWizard.aaAAARptUserRptProcSettingDataTable, "qProcName", cmbProcName)
         End Function
 
         ''' <summary>
@@ -173,12 +173,17 @@ Namespace Services
         End Sub
 
         Public Sub SaveProcSetting(ByVal cmbProcName As String, ByVal CmbProcType As String, ByVal MemoQuery As String, ByVal str_Param As String, ByVal str_AutoValue As String, ByVal str_Path As String, ByVal str_Template As String, ByVal str_FileType As String, ByVal str_DefValue As String, ByVal str_CaptionValue As String) Implements IRadarReportService.SaveProcSetting
+            Upsert("aaAAARptUserRptProcSetting", 1, "qProcName", cmbProcName, "Type", CmbProcType, "vaExternalLink", MemoQuery, "Param", str_Param, "AutoValue", str_AutoValue, "TemplatePath", str_Path, "Template", str_Template, "FileType", str_FileType, "DefValue", str_DefValue, "CaptionValue", str_CaptionValue)
         End Sub
 
         Public Sub DeleteProcSetting(ByVal cmbProcName As String) Implements IRadarReportService.DeleteProcSetting
+            Delete("aaAAARptUserRptProcSetting", "qProcName", cmbProcName)
         End Sub
 
+        ' Keeps a user-defined report's parameters on its template: the list (name,caption|...),
+        ' the look-up tags, the control types and the default values, each "|"-separated.
         Public Sub UserReportParamTag(ByVal cmbRptName As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String) Implements IRadarReportService.UserReportParamTag
+            Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", cmbRptName, "UDParamList", p2, "UDParamTag", p3, "UDParamControl", p4, "UDParamDefVal", p5)
         End Sub
 
         Public Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal p10 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportWizardRecord

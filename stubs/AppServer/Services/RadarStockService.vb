@@ -176,7 +176,8 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtOrderDataByOrdGrpID(ByVal OrderGrpID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByOrdGrpID
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "OrderGrpID", KeyOrAll(OrderGrpID))
+            ' The order's own columns only: the screens add their display Status column to it.
+            Return Filtered(New DsProEqtFo.FoEqtPositionTrnDataTable, "OrderGrpID", KeyOrAll(OrderGrpID))
         End Function
 
         Public Function GetFoEqtOrderDataByReAllocation_CD(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByReAllocation_CD
@@ -333,7 +334,8 @@ Namespace Services
         End Function
 
         Public Function GetMstStockView(ByVal StockCode As String, ByVal GetBoBizDate As Date) As DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable Implements IRadarStockService.GetMstStockView
-            Return ListRows(New DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable, "qStockCode", KeyOrAll(StockCode))
+            ' The view's own columns only: the screen adds its NAV, share and lending columns to it.
+            Return Filtered(New DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable, "qStockCode", KeyOrAll(StockCode))
         End Function
 
         Public Function GetNAVByFund(ByVal FundCode As String) As Decimal Implements IRadarStockService.GetNAVByFund

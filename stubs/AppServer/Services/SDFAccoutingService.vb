@@ -69,7 +69,7 @@ Namespace Services
         End Function
 
         Public Function GetGLAssetFinGrpData(ByVal GLCode As String, ByVal AssetAccType As String, ByVal FinGrp3 As String) As dsSDFAccounting.BoAAAGLAssetFinGrpSdfDataTable Implements ISDFAccoutingService.GetGLAssetFinGrpData
-            Return Filtered(New dsSDFAccounting.BoAAAGLAssetFinGrpSdfDataTable, "qGLCode", GLCode, "qAssetAccType", AssetAccType)
+            Return Filtered(New dsSDFAccounting.BoAAAGLAssetFinGrpSdfDataTable, "qGLCode", GLCode, "qAssetAccType", AssetAccType, "qRptGrp3ID", FinGrp3)
         End Function
 
         Public Function GetGLChart() As dsSDFAccounting.BoAAAGLChartSdfDataTable Implements ISDFAccoutingService.GetGLChart
@@ -89,7 +89,7 @@ Namespace Services
         End Function
 
         Public Function GetGLMapLibCode(ByVal Substring As String) As dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable Implements ISDFAccoutingService.GetGLMapLibCode
-            Return Filtered(New dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable)
+            Return Filtered(New dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable, "qGLMapLib", Substring)
         End Function
 
         Public Function GetPaymentModeLookUp(ByVal PayMode As String, ByVal Top As String) As dsSDFAccounting.paaAAAPaymentModeSdfLookUpDataTable Implements ISDFAccoutingService.GetPaymentModeLookUp
@@ -121,7 +121,7 @@ Namespace Services
         End Sub
 
         Public Function UpDateGLChart(ByVal qGLCode As String, ByVal MapGL As String, ByVal Description As String, ByVal ValGL As Boolean, ByVal TBType As String, ByVal qRptGrpID As String, ByVal qRptGrp1ID As String, ByVal qRptGrp2ID As String, ByVal CashFlag As Short, ByVal BlockFlag As Short, ByVal ExpFlag As Short) As Boolean Implements ISDFAccoutingService.UpDateGLChart
-            Return Upsert("BoAAAGLChartSdf", 1, "qGLCode", qGLCode, "MapGL", MapGL, "Description", Description, "ValGL", ValGL, "TBType", TBType, "qRptGrpID", qRptGrpID, "qRptGrp1ID", qRptGrp1ID, "qRptGrp2ID", qRptGrp2ID, "CashFlag", CashFlag, "BlockFlag", BlockFlag, "ExpFlag", ExpFlag)
+            Return Upsert("BoAAAGLChartSdf", 1, "qGLCode", qGLCode, "MapGL", MapGL, "Description", Description, "ValuationGL", ValGL, "TBType", TBType, "qRptGrpID", qRptGrpID, "qRptGrp1ID", qRptGrp1ID, "qRptGrp2ID", qRptGrp2ID, "CashFlag", CashFlag, "BlockFlag", BlockFlag, "ExpFlag", ExpFlag)
         End Function
 
     End Class

@@ -19,7 +19,7 @@ Namespace Services
         End Function
 
         Public Function GetBNDCashflowRate(ByVal StockCode As String, ByVal HistDate As Date) As dsSDFBond.aaBNDVariableRateSdfDataTable Implements ISDFBondService.GetBNDCashflowRate
-            Return Filtered(New dsSDFBond.aaBNDVariableRateSdfDataTable, "qStockCode", StockCode)
+            Return Filtered(New dsSDFBond.aaBNDVariableRateSdfDataTable, "qStockCode", StockCode, "HistoryDate", HistDate)
         End Function
 
         Public Function GetBNDRatingByRank(ByVal Rank As Double) As dsSDFBond.aaBndRatingPdfDataTable Implements ISDFBondService.GetBNDRatingByRank

@@ -27,7 +27,16 @@ Namespace Services
         End Function
 
         Public Function ChangeAgentProcessByFund(ByVal dtFund As Global.FendarenServiceRef.RS_SDFTran.dsSDFTran.spGetFundListByPrincipalNTypeDataTable, ByVal AgentTo As String, ByVal EffectiveDate As Date, ByVal TransferAsset As Boolean) As Boolean Implements ISDFCPService.ChangeAgentProcessByFund
-            Save(dtFund)
+            ' Each fund's agent becomes AgentTo from the effective date: its agent history rows from that date on
+            ' are replaced by one for the new agent.
+            For Each fund As DataRow In dtFund.Rows
+                If fund.RowState = DataRowState.Deleted Then Continue For
+                Dim code As String = Text(fund("qFundCode"))
+                For Each later As DataRow In Table("_AgentFundHst").Rows.Cast(Of DataRow).Where(Function(r) r.Table.Columns.Contains("qFundCode") AndAlso Same(r("qFundCode"), code) AndAlso CDate(ToType(r("EffectiveDate"), GetType(Date))) >= EffectiveDate.Date).ToArray()
+                    Delete("_AgentFundHst", "qFundCode", code, "EffectiveDate", later("EffectiveDate"))
+                Next
+                Insert("_AgentFundHst", "qFundCode", code, "qAgentCode", AgentTo, "qAgentFrom", Text(fund("AgentCode")), "EffectiveDate", Text(EffectiveDate.Date), "TransferAsset", TransferAsset)
+            Next
             Return True
         End Function
 
@@ -131,7 +140,8 @@ Namespace Services
         End Function
 
         Public Function GetAgentFundDataByDateGreaterNFund(ByVal qFundCode As String, ByVal EffectiveDate As Date) As DsProAgyBo._AgentFundHstDataTable Implements ISDFCPService.GetAgentFundDataByDateGreaterNFund
-            Return Filtered(New DsProAgyBo._AgentFundHstDataTable, "qFundCode", qFundCode)
+            ' The fund's agent history rows dated after the effective date.
+            Return RowsWhere(New DsProAgyBo._AgentFundHstDataTable, Function(r) r.Table.Columns.Contains("qFundCode") AndAlso Same(r("qFundCode"), qFundCode) AndAlso CDate(ToType(r("EffectiveDate"), GetType(Date))) > EffectiveDate.Date)
         End Function
 
         Public Function GetAgentLendingTagging(ByVal Code As String) As DsProAgyBo._AgentLendingTaggingSdfDataTable Implements ISDFCPService.GetAgentLendingTagging
@@ -151,7 +161,8 @@ Namespace Services
         End Function
 
         Public Function GetAgentMiscCommTrnByFilter(ByVal source As String, ByVal startDate As String, ByVal endDate As String) As DataTable Implements ISDFCPService.GetAgentMiscCommTrnByFilter
-            Return Filtered(Table("_AgentMiscCommTrn").Clone())
+            ' The transactions of the source (a pattern, %% for every source) dated from the start to the end date.
+            Return FilteredBetween(Table("_AgentMiscCommTrn").Clone(), "TrnDate", CDate(startDate), CDate(endDate), "Source", source)
         End Function
 
         Public Function GetAgentNotAccountCAT(ByVal Code As String, ByVal arg1 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentNotAccountCAT
@@ -387,6 +398,8 @@ Namespace Services
         End Sub
 
         Public Sub UpdateAgentMiscCommTrn(ByVal changes As DataTable) Implements ISDFCPService.UpdateAgentMiscCommTrn
+            ' A transaction is known by its TrnID (the screen sends its own columns, such as Delete, too).
+            If changes IsNot Nothing AndAlso changes.Columns.Contains("TrnID") Then changes.PrimaryKey = {changes.Columns("TrnID")}
             Save(changes)
         End Sub
 

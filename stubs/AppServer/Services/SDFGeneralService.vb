@@ -78,7 +78,7 @@ Namespace Services
         End Function
 
         Public Function GetDataByStockcodeProductTypeCPcode(ByVal StockCode As String, ByVal ProductType As String, ByVal CPCode As String) As dsSDFGeneral.FoAAAQuotationTrnDataTable Implements ISDFGeneralService.GetDataByStockcodeProductTypeCPcode
-            Return Filtered(New dsSDFGeneral.FoAAAQuotationTrnDataTable, "qStockCode", StockCode, "qProductType", ProductType, "qCPCode", CPCode)
+            Return Filtered(New dsSDFGeneral.FoAAAQuotationTrnDataTable, "qStockCode", AllOr(StockCode), "qProductType", AllOr(ProductType), "qCPCode", AllOr(CPCode))
         End Function
 
         Public Function GetEmailSetting(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSetting
@@ -94,11 +94,11 @@ Namespace Services
         End Function
 
         Public Function GetFundRptAttributeByAttribute(ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetFundRptAttributeByAttribute
-            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable)
+            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable, "qRptAttGrp", "FUND", "Attribute", ReportAttribute)
         End Function
 
         Public Function GetReportAttributeByRptAttGrpNAttribute(ByVal arg0 As String, ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByRptAttGrpNAttribute
-            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable)
+            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable, "qRptAttGrp", arg0, "Attribute", ReportAttribute)
         End Function
 
         Public Function GetReportAttributeByStockCode(ByVal StockCode As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByStockCode

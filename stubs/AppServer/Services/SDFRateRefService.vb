@@ -25,8 +25,9 @@ Namespace Services
             Save(DT)
         End Sub
 
-        Public Function GetBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String) As dsSDFRateRef.aaAAARateBenchmarkSdfDataTable Implements ISDFRateRefService.GetBenchMarkRate
-            Return Filtered(New dsSDFRateRef.aaAAARateBenchmarkSdfDataTable, "qDate", DateValue, "qBenchmarkCode", RateCode)
+        Public Function GetBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String) As dsSDFRateRef.paaAAAFloatIndexRateSDFSelectDataTable Implements ISDFRateRefService.GetBenchMarkRate
+            ' The curve of the benchmark on that day: one row per tenor (t) with its bid and offer.
+            Return FilteredFrom("aaAAARateBenchmarkSdf", New dsSDFRateRef.paaAAAFloatIndexRateSDFSelectDataTable, "qDate", DateValue.Date, "qBenchmarkCode", RateCode)
         End Function
 
         Public Function GetClosePrice(ByVal StockCode As String) As Decimal Implements ISDFRateRefService.GetClosePrice
@@ -91,7 +92,12 @@ Namespace Services
         End Sub
 
         Public Sub UpdateBenchMarkRate(ByVal DateValue As Date, ByVal RateCode As String, ByVal DtRate As dsSDFRateRef.paaAAAFloatIndexRateSDFSelectDataTable) Implements ISDFRateRefService.UpdateBenchMarkRate
-            Save(DtRate)
+            ' The rows sent are the whole curve of the benchmark on that day: they replace the ones kept.
+            Delete("aaAAARateBenchmarkSdf", "qDate", DateValue.Date, "qBenchmarkCode", RateCode)
+            For Each rate As DataRow In DtRate.Rows
+                If rate.RowState = DataRowState.Deleted Then Continue For
+                Insert("aaAAARateBenchmarkSdf", "qBenchmarkCode", RateCode, "qDate", DateValue.Date, "t", rate("t"), "Bid", rate("Bid"), "Offer", rate("Offer"), "KeyInDate", Date.Now)
+            Next
         End Sub
 
         Public Sub UpdateCurrencyPairSdf(ByVal DTCcyPair As dsSDFRateRef.aaAAACurrencyPairSdfDataTable) Implements ISDFRateRefService.UpdateCurrencyPairSdf

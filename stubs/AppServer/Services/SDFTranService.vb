@@ -47,7 +47,23 @@ Namespace Services
         End Sub
 
         Public Function GetFundListByPrincipalNType(ByVal Principal As String, ByVal AccType As String) As dsSDFTran.spGetFundListByPrincipalNTypeDataTable Implements ISDFTranService.GetFundListByPrincipalNType
-            Return FilteredFrom("aaAAAAmlaPrincipalSdf", New dsSDFTran.spGetFundListByPrincipalNTypeDataTable, "Principal", Principal)
+            ' The funds the principal is tagged to, SINGLE those the principal holds alone and JOINT those held
+            ' with others, each with its agent: the one of the fund's latest agent history row, else the fund's own.
+            Dim result As New dsSDFTran.spGetFundListByPrincipalNTypeDataTable
+            Dim tagging As DataRow() = Table("aaAAAAmlaTaggingSdf").Select()
+            Dim history As DataTable = Table("_AgentFundHst")
+            For Each fund As String In tagging.Where(Function(r) Same(r("Principal"), Principal)).Select(Function(r) Text(r("qFundCode"))).Distinct()
+                Dim holders As Integer = tagging.Where(Function(r) Same(r("qFundCode"), fund)).Select(Function(r) Text(r("Principal"))).Distinct().Count()
+                If (holders > 1) <> String.Equals(AccType, "JOINT", StringComparison.OrdinalIgnoreCase) Then Continue For
+                Dim agent As String = Desc("AgentCode", "aaAAAFundSdf", "qFundCode", fund)
+                If history.Columns.Contains("qFundCode") Then
+                    Dim latest As DataRow = history.Select("qFundCode = '" & fund.Replace("'", "''") & "'", "EffectiveDate DESC").FirstOrDefault()
+                    If latest IsNot Nothing Then agent = Text(latest("qAgentCode"))
+                End If
+                result.Rows.Add(fund, agent, Desc("AgentName", "_AgentSdf", "qAgentCode", agent))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetAmlaControlPersonByPrincipalAndControlPerson(ByVal Principal As String, ByVal ControlPerson As String) As dsSDFTran.aaAAAAmlaControlPersonSdfDataTable Implements ISDFTranService.GetAmlaControlPersonByPrincipalAndControlPerson
@@ -203,7 +219,7 @@ Namespace Services
         End Sub
 
         Public Function UpdImpRatio(ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpRatio As Double) As Boolean Implements ISDFTranService.UpdImpRatio
-            Return Upsert("ImpRatio", 2, "qFundCode", qFundCode, "qStockCode", qStockCode, "ImpRatio", ImpRatio)
+            Return Upsert("ImpRatio", 2, "qFundCode", qFundCode, "qStockCode", qStockCode, "ImpureRatio", ImpRatio)
         End Function
 
         Public Function GetImpRatioByFundStock(ByVal qFundCode As String, ByVal qStockCode As String) As DataTable Implements ISDFTranService.GetImpRatioByFundStock

@@ -39,7 +39,8 @@ Namespace Services
         End Sub
 
         Public Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal arg3 As Integer) As DataTable Implements ITransactionService.GetAccountViewListing
-            Return Listing("GetAccountViewListing")
+            ' The screen joins three result sets on tagID: 1 the accounts, 2 their holdings history, 3 their clients.
+            Return Listing(CStr(Choose(arg3, "AccountViewAcc", "AccountViewByFundHst", "AccountViewClient")), "qProductType", KeyOrAll(ProdType))
         End Function
 
         Public Function GetAfterCorpEvtList(ByVal StockCode As String, ByVal EntStockCode As String, ByVal OrgCode As String, ByVal ExDate As Date, ByVal d_ExePrice As Double, ByVal Ratio As Decimal, ByVal DivRate As Double, ByVal TEDivRate As Double, ByVal TaxRate As Double, ByVal RoundingDecPoint As Integer, ByVal RoundingOpt As Integer, ByVal HoldBasis As Integer, ByVal LiveMode As Boolean, ByVal OthFeeRate As Double, ByVal d_ReinvestPrice As Double, ByVal ReinvestmentDate As Date, ByVal AccartualDate As Date, ByVal Curr As String, ByVal ByGrossProceed As Integer) As DataTable Implements ITransactionService.GetAfterCorpEvtList
@@ -60,7 +61,13 @@ Namespace Services
         End Function
 
         Public Function GetBoAAAPositionTrnByTradeDateCP_EQTSBL(ByVal DtTradedate As Date, ByVal ObjectValue As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetBoAAAPositionTrnByTradeDateCP_EQTSBL
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable)
+            ' The deals of that trade day with that counterparty.
+            Dim result As DsProGenBo.BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qCPCode", ObjectValue)
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not InRange(row, "TradeDate", DtTradedate, DtTradedate) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCLAByParcelID(ByVal ParcelID As String) As String Implements ITransactionService.GetCLAByParcelID
@@ -88,7 +95,26 @@ Namespace Services
         End Function
 
         Public Function GetEvtDeclareTrnListNStatus(ByVal ExDate As Date, ByVal Cycle As Integer) As DataTable Implements ITransactionService.GetEvtDeclareTrnListNStatus
-            Return Listing("BoEqtEvtDeclareTrn")
+            ' The events declared to execute that day, with their stock's name and whether they were
+            ' generated already (DECSTATUS T) or not yet (F).
+            Dim result As New DataTable("EvtDeclareTrnListNStatus")
+            For Each column As String In {"DECLAREID", "ExecuteDate", "qStockCode", "StockName", "qTrnCode", "TrnDesc", "ReinvestmentPrice", "Ramarks", "Ratio", "DivRate", "TEDivRate", "TaxRate", "OthDivFeeRate", "RIGHTSCODE", "ExercisePrice", "TBasis", "DeclareDate", "SELECTDATE", "DECSTATUS", "SettleCurr"}
+                result.Columns.Add(column, If(column.EndsWith("Date") OrElse column = "SELECTDATE", GetType(Date), GetType(String)))
+            Next
+            For Each row As DataRow In Table("BoEqtEvtDeclareTrn").Select().Where(Function(r) InRange(r, "ExecuteDate", ExDate, ExDate))
+                Dim target As DataRow = result.NewRow()
+                For Each column As DataColumn In result.Columns
+                    If row.Table.Columns.Contains(column.ColumnName) Then target(column) = ToType(row(column.ColumnName), column.DataType)
+                Next
+                target("DECLAREID") = row("qEvtDeclareID")
+                target("StockName") = Find("StockName", "aaAAASecuritySdf", "qStockCode", Text(row("qStockCode")))
+                If row.Table.Columns.Contains("Remarks") Then target("Ramarks") = row("Remarks")
+                If row.Table.Columns.Contains("RightsCode") Then target("RIGHTSCODE") = row("RightsCode")
+                target("DECSTATUS") = If(row.Table.Columns.Contains("DecStatus") AndAlso Text(row("DecStatus")) = "T", "T", "F")
+                result.Rows.Add(target)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetFoAAATransactionTrn_Error() As DsProGenFo.FoAAATransactionTrnDataTable Implements ITransactionService.GetFoAAATransactionTrn_Error
@@ -183,8 +209,10 @@ Namespace Services
             Return NextNo("TRX")
         End Function
 
-        Public Function PropDeal(ByVal FundCode As String, ByVal StockCode As String, ByVal ParcelCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal arg5 As Boolean, ByVal RentPerSF As Integer, ByVal GrossRent As Integer, ByVal StartDate As Date, ByVal RentPeriod As Integer, ByVal RentFreePeriod As Integer, ByVal RentDeposit As Integer, ByVal RentDepositType As String, ByVal OtherDeposit As Integer, ByVal Tenant As String, ByRef ErrMsg As String, ByVal TradeDate2 As Date, ByVal CP As String, ByVal ExchangeRate As String, ByVal Commission As String, ByVal OtherExpenses As String, ByVal StampDuty As String, ByVal SettleDate As Date, ByVal textValue As String, ByVal Remark As String, Optional ByVal Taxes As String = "") As Boolean Implements ITransactionService.PropDeal
+        Public Function PropDeal(ByVal FundCode As String, ByVal StockCode As String, ByVal ParcelCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal arg5 As Boolean, ByVal RentPerSF As Double, ByVal GrossRent As Double, ByVal StartDate As Date, ByVal RentPeriod As Integer, ByVal RentFreePeriod As Integer, ByVal RentDeposit As Double, ByVal RentDepositType As String, ByVal OtherDeposit As Double, ByVal Tenant As String, ByRef ErrMsg As String, ByVal TradeDate2 As Date, ByVal CP As String, ByVal ExchangeRate As String, ByVal Commission As String, ByVal OtherExpenses As String, ByVal StampDuty As String, ByVal SettleDate As Date, ByVal textValue As String, ByVal Remark As String, Optional ByVal Taxes As String = "") As Boolean Implements ITransactionService.PropDeal
             ErrMsg = ""
+            ' A rent (PR) puts the rent's terms on the parcel rented, which is then rented out.
+            If TranType = "PR" Then Upsert("aaProParcelPdf", 2, "qStockCode", StockCode, "qParcelCode", ParcelCode, "RentPerSF", RentPerSF, "GrossRent", GrossRent, "AgreementStartDate", StartDate, "RentFreePeriod", RentFreePeriod, "RentDeposit", RentDeposit, "RentDepositType", RentDepositType, "OtherDeposit", OtherDeposit, "qCPCode", Tenant, "RentedFlag", 1)
             Return True
         End Function
 
@@ -241,9 +269,24 @@ Namespace Services
         End Sub
 
         Public Sub UpdateSettleCurrByEvtID(ByVal DECLAREID As String, ByVal Currency As String) Implements ITransactionService.UpdateSettleCurrByEvtID
+            SetDeclared(DECLAREID, "SettleCurr", Currency)
         End Sub
 
         Public Sub UpdateStatusByEvtID(ByVal EvtID As String) Implements ITransactionService.UpdateStatusByEvtID
+            ' The events named (comma separated) are marked generated.
+            For Each declareID As String In EvtID.Split(","c)
+                SetDeclared(declareID, "DecStatus", "T")
+            Next
+        End Sub
+
+        ''' <summary>Sets the column of the declared event's store row (the column is added when the store has none).</summary>
+        Private Sub SetDeclared(ByVal declareID As String, ByVal column As String, ByVal value As String)
+            Dim store As DataTable = Table("BoEqtEvtDeclareTrn")
+            If Not store.Columns.Contains(column) Then store.Columns.Add(column, GetType(String))
+            For Each row As DataRow In store.Select().Where(Function(r) Same(r("qEvtDeclareID"), declareID.Trim()))
+                row(column) = value
+            Next
+            store.AcceptChanges()
         End Sub
 
         Public Function UpdateTransactionBatchID(ByVal DTTrn As DataTable, ByVal BatchID As String, ByRef ErrMsg As String) As Boolean Implements ITransactionService.UpdateTransactionBatchID

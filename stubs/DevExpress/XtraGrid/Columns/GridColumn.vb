@@ -167,7 +167,8 @@ Namespace DevExpress.XtraGrid.Columns
 
         Friend ReadOnly Property IsUnbound As Boolean
             Get
-                Return UnboundType <> DevExpress.Data.UnboundColumnType.Bound OrElse UnboundExpression <> ""
+                ' A column named like a field of the data source shows that field, whatever its UnboundType.
+                Return UnboundExpression <> "" OrElse (UnboundType <> DevExpress.Data.UnboundColumnType.Bound AndAlso (m_View Is Nothing OrElse Not m_View.HasField(FieldName)))
             End Get
         End Property
 

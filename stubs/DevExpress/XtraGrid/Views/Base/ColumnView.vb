@@ -204,6 +204,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return p.PropertyType
         End Function
 
+        Friend Function HasField(fieldName As String) As Boolean
+            Return FindProperty(fieldName) IsNot Nothing
+        End Function
+
         Private Function FindProperty(fieldName As String) As PropertyDescriptor
             If String.IsNullOrEmpty(fieldName) Then Return Nothing
             Return GetItemProperties().Find(fieldName, True)

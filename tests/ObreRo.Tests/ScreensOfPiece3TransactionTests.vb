@@ -1,0 +1,369 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports ObreRo
+
+' The transaction screens that the ribbon handlers of FormOnePortFolioMain.3.vb open, each created as its
+' handler creates it, driven through its own editors and buttons against the server stand-in.
+Public Class ScreensOfPiece3TransactionTests
+
+    <Fact>
+    Public Sub ContractNoteListsTheCounterpartysDealsOfTheDayAndSavesTheNoteKeyedIn()
+        SignIn()
+        Dim oUC As New UcRPEQTContractNoteScr
+        Tab(oUC, "Contract Note", Sub()
+                                      Dim grid As GridControl = Find(Of GridControl)(oUC, "GridTran")
+                                      Find(Of DateEdit)(oUC, "DtTradedate").DateTime = #11/3/2026#
+                                      ' No counterparty chosen: nothing is listed.
+                                      Assert.Null(grid.DataSource)
+                                      Pick(oUC, "CmbCPCode", "BRK01")
+                                      Assert.Equal(New String() {"CNT00001", "CNT00002"}, Column(grid, "qEventTrxID").ToArray())
+
+                                      Dim view As GridView = Find(Of GridControl)(oUC, "GridTran").MainView
+                                      view.SetRowCellValue(1, "ContractNote", "CN-H19B-0002")
+                                      Answers.Enqueue(DialogResult.Yes)
+                                      Press(oUC, "BtnSave")
+                                      Assert.Contains(MYLanguage.Str_SuccessfullySaved, Messages)
+                                      Dim saved As DataRow = StoreRows("BoAAAPositionTrn").Single(Function(r) Convert.ToString(r("qEventTrxID")) = "CNT00002")
+                                      Assert.Equal("CN-H19B-0002", Convert.ToString(saved("ContractNote")))
+                                      Assert.Equal("admin", Convert.ToString(saved("KeyInBy")))
+                                      ' The deal whose note was not touched is not sent.
+                                      Dim untouched As DataRow = StoreRows("BoAAAPositionTrn").Single(Function(r) Convert.ToString(r("qEventTrxID")) = "CNT00001")
+                                      Assert.Equal("", Convert.ToString(untouched("ContractNote")))
+                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FreezingBonusUnitsFreezesTheWholeHoldingAndRefusesToUnfreezeWhatIsNotFrozen()
+        SignIn()
+        Dim oUC As New UcRPFreezeBonusUnitTrn
+        Tab(oUC, "Freezing Bonus Unit Screen", Sub()
+                                                   Dim grid As GridControl = Find(Of GridControl)(oUC, "GridFreeze")
+                                                   TypeInto(Find(Of LookUpEdit)(oUC, "CmbFreezeStock"), "5347")
+                                                   Assert.Equal(New String() {"FRZM0001", "FRZM0002"}, Column(grid, "qMasterID").ToArray())
+
+                                                   ' Nothing frozen on the second holding yet: unfreezing it is refused.
+                                                   Dim view As GridView = grid.MainView
+                                                   view.FocusedRowHandle = 1
+                                                   Dim action As Repository.RepositoryItemButtonEdit = CType(view.Columns.ColumnByFieldName("GridColumn8").ColumnEdit, Repository.RepositoryItemButtonEdit)
+                                                   RaiseButtonClick(action, action.Buttons(1))
+                                                   Assert.Contains(MYLanguage.Str_NoFreezedUnit, Messages)
+
+                                                   ' Freezing the full amount of the second holding (2,500 units).
+                                                   WhenShown(Of FormFreezeUnit)(Sub(f)
+                                                                                    Assert.Equal("FUND02", Find(Of TextEdit)(f, "TxtFundCode").Text)
+                                                                                    Find(Of CheckEdit)(f, "ChkFreeze").Checked = True
+                                                                                    Assert.Equal("2,500.00", Find(Of TextEdit)(f, "TxtFreezeUnit").Text)
+                                                                                    Answers.Enqueue(DialogResult.OK)
+                                                                                    Press(f, "BtnSave")
+                                                                                End Sub)
+                                                   RaiseButtonClick(action, action.Buttons(0))
+                                                   Assert.Contains(MYLanguage.Str_SuccessfullySaved, Messages)
+                                                   Dim frozen As DataRow = StoreRows("aaEqtBonusFreezeUnitTrn").Single(Function(r) Convert.ToString(r("qMasterID")) = "FRZM0002")
+                                                   Assert.Equal(2500D, Convert.ToDecimal(frozen("FreezeUnit")))
+                                                   Assert.Contains(StoreRows("aaEqtFreezeTrnLog"), Function(r) Convert.ToString(r("qStockCode")) = "5347" AndAlso Convert.ToString(r("FreezeType")) = "F")
+                                                   ' The list shows the units now frozen.
+                                                   Assert.Equal(2500D, CDec(view.GetRowCellValue(1, "Freeze")))
+                                               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TransactionReversalListsOpenDealsAndReversesTheOneSelected()
+        SignIn()
+        Dim oUC As New UcRPTranReversal
+        Dim eodDone As DataRow = StoreRows("_Setting").First(Function(r) Convert.ToString(r("S_Name")) = "EODCompleted_OP_UW")
+        Dim eodBefore As Object = eodDone("S_Value")
+        Try
+            Tab(oUC, "Transaction Reversal Screen", Sub()
+                                                        Dim grid As GridControl = Find(Of GridControl)(oUC, "gcTranList")
+                                                        Find(Of DateEdit)(oUC, "dtpTranDate").DateTime = #12/1/2026#
+                                                        Pick(oUC, "cmbFundCode", "FUND04")
+                                                        Pick(oUC, "cmbStockCode", "5347")
+                                                        Press(oUC, "btnListTran")
+                                                        ' The deals traded from that date on, the settled one marked.
+                                                        Assert.Equal(New String() {"REVT0001", "REVT0002"}, Column(grid, "qEventTrxID").ToArray())
+                                                        Assert.Equal(New String() {"True", "False"}, Column(grid, "Settled").ToArray())
+
+                                                        ' While the end of day integration has not completed, nothing is reversed.
+                                                        eodDone("S_Value") = "False"
+                                                        Press(oUC, "btnReverse")
+                                                        Assert.Contains("End of day integration for OnePortfolio and BelbeTor is in process, cannot proceed at this time.", Messages)
+
+                                                        eodDone("S_Value") = "True"
+                                                        ' Nothing selected: refused.
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(oUC, "btnReverse")
+                                                        Assert.Contains("Please Select Transaction To Reverse!", Messages)
+
+                                                        Dim view As GridView = grid.MainView
+                                                        view.SetRowCellValue(1, "Selection", True)
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(oUC, "btnReverse")
+                                                        Assert.Contains("1" & MYLanguage.Str_TransactionReversed, Messages)
+                                                        ' Listed again, the reversed deal is gone.
+                                                        Assert.Equal(New String() {"REVT0001"}, Column(grid, "qEventTrxID").ToArray())
+                                                    End Sub)
+        Finally
+            eodDone("S_Value") = eodBefore
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CashReservationRefusesADatePastAndSavesAndListsTheReservation()
+        SignIn()
+        Dim oUC As New UCRPCashReservation
+        Tab(oUC, "Cash Reservation", Sub()
+                                         Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+                                         Pick(oUC, "cmbFundCode", "FUND02")
+                                         Pick(oUC, "cmbSettCur", "MYR")
+                                         Dim amount As TextEdit = Find(Of TextEdit)(oUC, "txtAmount")
+                                         Dim indicator As LabelControl = Find(Of LabelControl)(oUC, "lblAmtIndicator")
+                                         amount.Text = "-150"
+                                         Assert.Equal(MYLanguage.Str_NegativeOutflow, indicator.Text)
+                                         amount.Text = "2500"
+                                         Assert.Equal(MYLanguage.Str_PositiveInflow, indicator.Text)
+                                         Find(Of RichTextBox)(oUC, "rtbRemarks").Text = "H19B reserve"
+
+                                         ' A reservation starting before the business date is refused.
+                                         Find(Of DateEdit)(oUC, "dtReserveStartDate").DateTime = bizDate.AddDays(-1)
+                                         Find(Of DateEdit)(oUC, "dtReserveEndDate").DateTime = bizDate.AddDays(7)
+                                         Press(oUC, "btnSave")
+                                         Assert.Contains(MYLanguage.Str_MsgDataValidationFail, Messages)
+                                         Assert.DoesNotContain(StoreRows("BoAAACashReservationTrn"), Function(r) Convert.ToString(r("Remarks")) = "H19B reserve")
+
+                                         Find(Of DateEdit)(oUC, "dtReserveStartDate").DateTime = bizDate
+                                         Press(oUC, "btnSave")
+                                         Assert.Contains(MYLanguage.Str_RecordSaved, Messages)
+                                         Dim saved As DataRow = StoreRows("BoAAACashReservationTrn").Single(Function(r) Convert.ToString(r("Remarks")) = "H19B reserve")
+                                         Assert.Equal("FUND02", Convert.ToString(saved("qFundCode")))
+                                         Assert.Equal(2500D, Convert.ToDecimal(saved("Amount")))
+                                         ' The screen is cleared for the next one, and the list shows the reservation saved.
+                                         Assert.Equal("", amount.Text)
+                                         Press(oUC, "btnList")
+                                         Assert.Contains("H19B reserve", Column(Find(Of GridControl)(oUC, "gcCshTrn"), "Remarks"))
+                                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GenerateCorporateEventListsTheDaysEventsGeneratesTheOneSelectedAndDeletesAnother()
+        SignIn()
+        Dim oUC As New UcRPExeCorpEvt
+        Tab(oUC, "Generate Corp. Event", Sub()
+                                             Dim grid As GridControl = Find(Of GridControl)(oUC, "GridControlExeCorpEvt")
+                                             Find(Of DateEdit)(oUC, "dtExDate").DateTime = #11/5/2026#
+                                             Press(oUC, "btnCorpRefresh")
+                                             Assert.Equal(New String() {"EVH19B01", "EVH19B02"}, Column(grid, "DECLAREID").ToArray())
+                                             Assert.Equal(New String() {"F", "F"}, Column(grid, "DECSTATUS").ToArray())
+                                             Assert.Equal("Malayan Banking Berhad", Column(grid, "StockName")(0))
+
+                                             ' The first is generated; its settlement currency, missing, is taken from its stock.
+                                             Dim view As GridView = grid.MainView
+                                             view.SetRowCellValue(0, "Select", True)
+                                             Press(oUC, "btnGenerate")
+                                             Assert.Equal(New String() {"T", "F"}, Column(grid, "DECSTATUS").ToArray())
+                                             Dim generated As DataRow = StoreRows("BoEqtEvtDeclareTrn").Single(Function(r) Convert.ToString(r("qEvtDeclareID")) = "EVH19B01")
+                                             Assert.Equal("MYR", Convert.ToString(generated("SettleCurr")))
+
+                                             ' Delete answered Yes removes the one selected.
+                                             view.SetRowCellValue(1, "Select", True)
+                                             Answers.Enqueue(DialogResult.Yes)
+                                             Press(oUC, "btnDelete")
+                                             Assert.Equal(New String() {"EVH19B01"}, Column(grid, "DECLAREID").ToArray())
+                                             Assert.DoesNotContain(StoreRows("BoEqtEvtDeclareTrn"), Function(r) Convert.ToString(r("qEvtDeclareID")) = "EVH19B02")
+                                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CashAdjustmentListsTheFundsPlacementsAndChangesTheRateOfTheOneSelected()
+        SignIn()
+        Dim oUC As New UCRPCashAdjustment
+        Tab(oUC, "Cash Adjustment", Sub()
+                                        Dim grid As GridControl = Find(Of GridControl)(oUC, "GCTrn")
+                                        Pick(oUC, "cmbFundCode", "FUND03")
+                                        Find(Of DateEdit)(oUC, "dtTradeDate").DateTime = #11/16/2026#
+                                        Press(oUC, "btnSearch")
+                                        ' The placement matured before that day is not listed; the rate shows in percent.
+                                        Assert.Equal(New String() {"CSHH19B01"}, Column(grid, "qMasterID").ToArray())
+                                        Assert.Equal(3.5D, CDec(Column(grid, "PurchaseYTM")(0)))
+                                        Assert.Equal("FDP", Column(grid, "qCshType")(0))
+
+                                        ' Nothing selected: nothing is changed.
+                                        Press(oUC, "btnUpdate")
+                                        Assert.Contains(MYLanguage.Str_NoRecordSelected, Messages)
+
+                                        Press(oUC, "btnSearch")
+                                        Dim view As GridView = grid.MainView
+                                        view.SetRowCellValue(0, "Selection", True)
+                                        view.SetRowCellValue(0, "PurchaseYTM", 4.25)
+                                        view.SetRowCellValue(0, "MaturityDate", #2/26/2027#)
+                                        Press(oUC, "btnUpdate")
+                                        Assert.Contains(Messages, Function(m) m.StartsWith("1 records updated."))
+                                        Dim holding As DataRow = StoreRows("BoAAAPositionMstHst").Single(Function(r) Convert.ToString(r("qMasterID")) = "CSHH19B01")
+                                        Assert.Equal(0.0425D, CDec(holding("PurchaseYTM")))
+                                        Assert.Equal(#2/26/2027#, CDate(holding("MaturityDate")).Date)
+                                    End Sub)
+    End Sub
+
+
+    <Fact>
+    Public Sub ProbeH19c()
+        SignIn()
+        Dim report As New List(Of String)
+        Dim makers As New List(Of Func(Of Control)) From {
+            Function() New UcRPRollTransaction, Function() New UcRPSimpleSettlement, Function() New UcRPCorpEvtDeclaration,
+            Function() New UcRPManualJournalEntryScr, Function() New UCRPRepoUpliftmentScr, Function() New UCRCBoCashDealEntry,
+            Function() New UCRPCashCurrencyTransfer, Function() New UcRPCashCapitalTrn, Function() New UcRPEQTDealEntryScr}
+        For Each m In makers
+            Dim name As String = "?"
+            Try
+                Dim c As Control = m()
+                name = c.GetType().Name
+                Tab(c, name, Sub()
+                                 Application.DoEvents()
+                                 Diagnostics.Process.Start("import", "-window root /tmp/h19c-" & name & ".png").WaitForExit()
+                             End Sub)
+                report.Add(name & ": OK " & String.Join(" | ", Messages))
+            Catch ex As Exception
+                report.Add(name & ": " & ex.ToString().Substring(0, Math.Min(1500, ex.ToString().Length)) & " || " & String.Join(" | ", Messages))
+            End Try
+        Next
+        IO.File.WriteAllLines("/tmp/h19c-probe.txt", report)
+    End Sub
+
+
+    <Fact>
+    Public Sub ManualJournalTakesBalancedLedgerLinesOnlyAndSavesThemAsOneJournal()
+        SignIn()
+        Dim oUC As New UcRPManualJournalEntryScr
+        Dim eodDone As DataRow = StoreRows("_Setting").First(Function(r) Convert.ToString(r("S_Name")) = "EODCompleted_OP_UW")
+        Dim eodBefore As Object = eodDone("S_Value")
+        Dim description As String = "H19C audit fee " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Try
+            eodDone("S_Value") = "True"
+            Tab(oUC, "Manual Journal Entry Screen", Sub()
+                                                        Dim grid As GridControl = Find(Of GridControl)(oUC, "gcLedger")
+                                                        Press(oUC, "btnSingleEntry")
+                                                        ListAndPick(oUC, "CmbFundCode", "FUND01")
+                                                        ' The currency follows the fund.
+                                                        Assert.Equal("MYR", Find(Of LookUpEdit)(oUC, "CmbCurrency").EditValue)
+                                                        ListAndPick(oUC, "CmbAccountCode", "610190")
+                                                        ListAndPick(oUC, "cmbAssetAccCode", "001")
+                                                        Find(Of MemoEdit)(oUC, "mmDescription").Text = description
+                                                        Find(Of ComboBoxEdit)(oUC, "CmbLedgerType").SelectedIndex = 0
+                                                        ' No amount: the line is not added.
+                                                        Press(oUC, "btnAddLedger")
+                                                        Assert.Empty(Column(grid, "GLCode"))
+
+                                                        Find(Of CalcEdit)(oUC, "calAmount").Value = 1200.5D
+                                                        Press(oUC, "btnAddLedger")
+                                                        Assert.Equal(New String() {"610190"}, Column(grid, "Account").ToArray())
+                                                        Assert.EndsWith("-MYR001-610190", Column(grid, "GLCode")(0))
+                                                        ' One side only: out of balance by the amount, and it is not saved.
+                                                        Assert.Equal(1200.5D, Find(Of CalcEdit)(oUC, "calOutOfBalance").Value)
+                                                        Press(oUC, "btnMJournalSave")
+                                                        Assert.Contains(MYLanguage.Str_LedgerNotBalance, Messages)
+                                                        Assert.DoesNotContain(StoreRows("BoAAAManualJournalTrn"), Function(r) Convert.ToString(r("Description")) = description)
+
+                                                        ListAndPick(oUC, "CmbAccountCode", "220190")
+                                                        ListAndPick(oUC, "cmbAssetAccCode", "001")
+                                                        Find(Of MemoEdit)(oUC, "mmDescription").Text = description
+                                                        Find(Of ComboBoxEdit)(oUC, "CmbLedgerType").SelectedIndex = 1
+                                                        Find(Of CalcEdit)(oUC, "calAmount").Value = 1200.5D
+                                                        Press(oUC, "btnAddLedger")
+                                                        Assert.Equal(0D, Find(Of CalcEdit)(oUC, "calOutOfBalance").Value)
+
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(oUC, "btnMJournalSave")
+                                                        Assert.Contains(Messages, Function(m) m.StartsWith(MYLanguage.Str_ManJournalSaved))
+                                                        Dim saved As DataRow() = StoreRows("BoAAAManualJournalTrn").Where(Function(r) Convert.ToString(r("Description")) = description).ToArray()
+                                                        Assert.Equal(2, saved.Length)
+                                                        Assert.Equal(1, saved.Select(Function(r) Convert.ToString(r("JournalID"))).Distinct().Count())
+                                                        Assert.Equal(New Decimal() {1200.5D, -1200.5D}, saved.Select(Function(r) Convert.ToDecimal(r("Amount"))).ToArray())
+                                                        Assert.All(saved, Sub(r) Assert.Equal("P", Convert.ToString(r("ApprovalStatus"))))
+                                                        ' The screen is cleared for the next journal.
+                                                        Assert.Empty(Column(grid, "GLCode"))
+                                                    End Sub)
+        Finally
+            eodDone("S_Value") = eodBefore
+        End Try
+    End Sub
+
+    ' ---- Helpers ----
+
+    ''' <summary>Opens the screen in a tab as its ribbon handler does; message boxes the screen shows while it
+    ''' loads (before the tab host is shown) are closed and recorded too.</summary>
+    Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
+        Dim loading As Boolean = True
+        Dim closer As New Timer With {.Interval = 100}
+        Dim early As New List(Of String)
+        AddHandler closer.Tick, Sub()
+                                    If Not loading Then Return
+                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If open.GetType().Name.Contains("MessageBox") Then
+                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
+                                            open.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Dim failure As Exception = Nothing
+        Try
+            OpenTab(screen, title, Sub()
+                                       loading = False
+                                       Try
+                                           Assert.Empty(early)
+                                           stepOnScreen()
+                                       Catch ex As Exception
+                                           ' A failed step closes the tab host, then fails the test.
+                                           failure = ex
+                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
+                                       End Try
+                                   End Sub)
+        Finally
+            closer.Stop()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
+    End Sub
+
+    ''' <summary>Opens a look-up's list with its own button (which loads it) and picks the value.</summary>
+    Private Shared Sub Pick(ByVal root As Control, ByVal name As String, ByVal value As Object)
+        Dim combo As LookUpEdit = Find(Of LookUpEdit)(root, name)
+        Dim listButton As Controls.EditorButton = combo.Properties.Buttons.Cast(Of Controls.EditorButton)().First(Function(b) b.Kind = Controls.ButtonPredefines.Combo OrElse b.Kind = Controls.ButtonPredefines.DropDown OrElse b.Kind = Controls.ButtonPredefines.Ellipsis)
+        combo.PerformClick(listButton)
+        combo.ClosePopup()
+        combo.EditValue = value
+        Assert.Equal(value, combo.EditValue)
+    End Sub
+
+
+    ''' <summary>Keys the text into a look-up (its handler loads the list of what matches), then picks the value from that list.</summary>
+    Private Shared Sub ListAndPick(ByVal root As Control, ByVal name As String, ByVal value As Object)
+        Dim combo As LookUpEdit = Find(Of LookUpEdit)(root, name)
+        TypeInto(combo, CStr(value))
+        combo.ClosePopup()
+        Assert.NotNull(combo.Properties.GetDataSourceRowByKeyValue(value))
+        combo.EditValue = value
+        Assert.Equal(value, combo.EditValue)
+    End Sub
+
+    ''' <summary>Types the text into the look-up's box and leaves it, as a user keying a code in.</summary>
+    Private Shared Sub TypeInto(ByVal combo As LookUpEdit, ByVal text As String)
+        Dim box As ComboBox = AllControls(combo).OfType(Of ComboBox)().First()
+        box.Text = text
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks one button of a grid cell's button editor.</summary>
+    Private Shared Sub RaiseButtonClick(ByVal editor As Repository.RepositoryItemButtonEdit, ByVal button As Controls.EditorButton)
+        GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, New Object() {editor, New Controls.ButtonPressedEventArgs(button)})
+    End Sub
+
+    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
+    End Function
+
+    Private Shared Function StoreRows(ByVal table As String) As DataRow()
+        Return AppServer.Store.Table(table).Select()
+    End Function
+End Class
