@@ -15,7 +15,8 @@ Partial Public Module FendarenServices
     Private s_UserName As String
     Private s_Password As String
 
-    ''' <summary>The binding of every service: plain HTTP with large message limits, one connection a call.</summary>
+    ''' <summary>The binding of every service: plain HTTP with large message limits, one connection a call,
+    ''' each call made with no synchronization context (NoSyncContextBindingElement).</summary>
     Public Function CreateBinding() As Binding
         Dim binding As New BasicHttpBinding()
         binding.MaxReceivedMessageSize = Integer.MaxValue
@@ -32,6 +33,7 @@ Partial Public Module FendarenServices
         ' is now and then never answered.
         Dim custom As New CustomBinding(binding)
         custom.Elements.Find(Of HttpTransportBindingElement)().KeepAliveEnabled = False
+        custom.Elements.Insert(0, New NoSyncContextBindingElement)
         custom.SendTimeout = binding.SendTimeout
         custom.ReceiveTimeout = binding.ReceiveTimeout
         Return custom

@@ -312,6 +312,8 @@ Public Module Store
         Dim joinWord As String = "\s(?:inner\s+|left\s+(?:outer\s+)?)?join\s"
         Dim parts As String() = Regex.Split(name, joinWord, RegexOptions.IgnoreCase)
         Dim kinds As MatchCollection = Regex.Matches(name, joinWord, RegexOptions.IgnoreCase)
+        ' The table function listing a company's funds reads the fund table (the sample funds carry no company).
+        If Regex.IsMatch(name, "^(dbo\.)?fn_GetFundListByCompany\('[^']*'\)$", RegexOptions.IgnoreCase) Then Return Table("aaAAAFundSdf")
         If kinds.Count = 0 AndAlso Not Regex.IsMatch(name, "^\S+\s+[A-Za-z]$") Then Return Table(name)
 
         Dim tables As List(Of String) = parts.ToList()

@@ -274,4 +274,128 @@ Public Class ScreensOfPiece10Tests
         Assert.Equal({"Please select a Business Date before updating."}, refused)
         Assert.Equal({"Bond ratings imported for 20-Nov-2026."}, Messages)
     End Sub
+
+    Private Shared Function ListedIn(ByVal grid As GridControl, ByVal column As String) As List(Of String)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
+    End Function
+
+    ' PORTFOLIO > Data Access Management: New gives a user a fund group (listed after), Remove takes
+    ' it off again; ticking Enable stores the DARFundGrp setting.
+    <Fact>
+    Public Sub DataAccessManagementAssignsAFundGroupToAUser()
+        SignIn()
+        AppServer.Store.Table("_User_UserFundGrp").Select("U_ID = 'newuser'").ToList().ForEach(Sub(r) r.Delete())
+        AppServer.Store.Table("_User_UserFundGrp").AcceptChanges()
+        Dim myUc As New UcUserFundGrpList
+        Dim listed As List(Of String) = Nothing, selectedInForm As List(Of String) = Nothing, afterRemove As List(Of String) = Nothing
+        Dim enabled As String = Nothing, disabled As String = Nothing
+        OpenTab(myUc, "Data Access Management", Sub()
+                                                   Dim grid = Find(Of GridControl)(myUc, "GridData")
+                                                   WhenShown(Of FormUserFundGrp)(Sub(f)
+                                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbUser").SetMyValue("newuser")
+                                                                                     Dim groups = Find(Of GridControl)(f, "GridFundGrp")
+                                                                                     CType(groups.MainView, GridView).FocusedRowHandle = ListedIn(groups, "qFundGrpCode").IndexOf("GRP02")
+                                                                                     Press(f, "BtnAdd")
+                                                                                     selectedInForm = ListedIn(Find(Of GridControl)(f, "GridFundGrpSelected"), "qFundGrpCode")
+                                                                                 End Sub)
+                                                   Find(Of ToolStrip)(myUc, "ToolStripMain").Items("BtnNew").PerformClick()
+                                                   listed = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) CStr(r("U_ID")) = "newuser").Select(Function(r) CStr(r("qFundGrpCode"))).ToList()
+                                                   WhenShown(Of FormUserFundGrp)(Sub(f)
+                                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbUser").SetMyValue("newuser")
+                                                                                     Press(f, "BtnRemove")
+                                                                                     afterRemove = ListedIn(Find(Of GridControl)(f, "GridFundGrpSelected"), "qFundGrpCode")
+                                                                                 End Sub)
+                                                   Find(Of ToolStrip)(myUc, "ToolStripMain").Items("BtnNew").PerformClick()
+                                                   Dim chk = Find(Of CheckEdit)(myUc, "ChkEnable")
+                                                   chk.Checked = True
+                                                   enabled = CStr(StoreRow("_Setting", "S_Name", "DARFundGrp")("S_Value"))
+                                                   chk.Checked = False
+                                                   disabled = CStr(StoreRow("_Setting", "S_Name", "DARFundGrp")("S_Value"))
+                                               End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"GRP02"}, selectedInForm)
+        Assert.Equal({"GRP02"}, listed)
+        Assert.Empty(afterRemove)
+        Assert.Null(StoreRow("_User_UserFundGrp", "U_ID", "newuser"))
+        Assert.Equal("True", enabled)
+        Assert.Equal("False", disabled)
+    End Sub
+
+    ' PORTFOLIO > Margin Category Wizard: New with the category left blank saves nothing and keeps the
+    ' wizard open; filled in, the security's margin category is saved on the server under the user.
+    <Fact>
+    Public Sub MarginCategoryWizardSavesANewCategoryOfAStock()
+        SignIn()
+        Dim category As String = "M" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim uc As New UCSecurityMarginCatList
+        Dim stayedOpen As Boolean = False, closed As Boolean = False
+        OpenTab(uc, "Margin Category", Sub()
+                                           Dim grid = Find(Of GridUC)(uc, "GridUC1")
+                                           WhenShown(Of FormSecurityMarginCat)(Sub(f)
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbStockCode").SetMyValue("1155")
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbCurrency").SetMyValue("MYR")
+                                                                                   Press(f, "BtnSave")
+                                                                                   stayedOpen = f.Visible
+                                                                               End Sub)
+                                           grid._ToolBar.Items("BtnNew1").PerformClick()
+                                           WhenShown(Of FormSecurityMarginCat)(Sub(f)
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbStockCode").SetMyValue("1155")
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbCategory").SetMyValue(category)
+                                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbCurrency").SetMyValue("MYR")
+                                                                                   Find(Of CalcEdit)(f, "calcLimit").EditValue = 250000D
+                                                                                   Press(f, "BtnSave")
+                                                                                   closed = Not f.Visible
+                                                                               End Sub)
+                                           grid._ToolBar.Items("BtnNew1").PerformClick()
+                                       End Sub)
+        Assert.True(stayedOpen)
+        Assert.True(closed)
+        Dim saved As DataRow = StoreRow("aaAAASecurityMarginCatSdf", "StockCategory", category)
+        Assert.Equal("1155", CStr(saved("qStockCode")))
+        Assert.Equal("MYR", CStr(saved("Currency")))
+        Assert.Equal(250000D, CDec(saved("Limit")))
+        Assert.Equal("admin", CStr(saved("KeyInBy")))
+        Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), CDate(saved("HistoryDate")))
+    End Sub
+
+    ' COMPLIANCE > AML Transaction Monitoring: for a user given the AMLMaker role the Generate button and
+    ' the Close Case column show; the open cases are listed numbered within their fund, and a case
+    ' closed (answered Yes) is archived on the server with the business date.
+    <Fact>
+    Public Sub AmlMonitoringClosesACaseForAnAmlMaker()
+        SignIn()
+        Dim code As String = "BS7" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("AML_BreachAction", "qActionID", New Random().Next(700000, 799999), "BreachSerialCode", code, "ResolutionNumber", "1", "qFundCode", "FUND01", "qStockCode", "1155", "ArchiveFlag", False)
+        AppServer.Store.Insert("AML_BreachWork", "BreachSerialCode", code, "ArchiveFlag", False)
+        AppServer.Store.Insert("_User_UserRole", "U_ID", "admin", "qRoleID", "AMLMaker")
+        Dim role As DataRow = AppServer.Store.Table("_User_UserRole").Select("U_ID = 'admin' AND qRoleID = 'AMLMaker'")(0)
+        Dim generateShown As Boolean = False, closeShown As Boolean = False, listed As List(Of String) = Nothing
+        Try
+            Dim uc As New UcRAAMLTransactionMonitoring
+            OpenTab(uc, "AML Transaction Monitoring", Sub()
+                                                          Dim gv As GridView = View(uc, "gcAMLTrnMonitoring")
+                                                          generateShown = Find(Of Control)(uc, "btnGenerate").Visible
+                                                          closeShown = gv.Columns.ColumnByName("gcCloseCase").Visible
+                                                          listed = ListedIn(Find(Of GridControl)(uc, "gcAMLTrnMonitoring"), "BreachSerialCode")
+                                                          gv.FocusedRowHandle = listed.IndexOf(code)
+                                                          Dim closeCase As Repository.RepositoryItemButtonEdit = CType(gv.Columns.ColumnByName("gcCloseCase").ColumnEdit, Repository.RepositoryItemButtonEdit)
+                                                          Answers.Enqueue(DialogResult.Yes)
+                                                          GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(closeCase, New Object() {closeCase, New ButtonPressedEventArgs(closeCase.Buttons(0))})
+                                                      End Sub)
+        Finally
+            role.Delete()
+            role.Table.AcceptChanges()
+        End Try
+        Assert.True(generateShown)
+        Assert.True(closeShown)
+        Assert.Contains(code, listed)
+        Assert.Contains(String.Format("Case {0} has been successfully closed and archived.", code), Messages)
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        For Each table As String In {"AML_BreachAction", "AML_BreachWork"}
+            Dim rows = AppServer.Store.Table(table).Select("BreachSerialCode = '" & code & "'")
+            Assert.Single(rows)
+            Assert.True(CBool(rows(0)("ArchiveFlag")))
+            Assert.Equal(bizDate, CDate(rows(0)("ArchiveDate")))
+        Next
+    End Sub
 End Class

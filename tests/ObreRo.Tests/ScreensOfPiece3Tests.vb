@@ -528,6 +528,74 @@ Public Class ScreensOfPiece3Tests
         Assert.Equal({"PROPERTY"}, StoreRows("_Limit_FundLimitType").Where(Function(r) Convert.ToString(r("qFundCode")) = "FUND05").Select(Function(r) Convert.ToString(r("LimitType"))).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub TransactionProcessRunsOnlyTheUploadsTicked()
+        SignIn()
+        Dim oUC As New UcRPTranProcess
+        Tab(oUC, "Transaction Processing", Sub()
+                                               Find(Of ComboBoxEdit)(oUC, "CmbIntExt").SelectedIndex = 0
+                                               Dim grid As GridControl = Find(Of GridControl)(oUC, "GridTranInt")
+                                               Dim uploads As DataTable = CType(grid.DataSource, DataTable)
+                                               Assert.Equal({"CSH", "EQT", "BND", "LNK", "FRX", "FWD", "UTF", "AAA"}, uploads.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("qProductType"))).ToArray())
+                                               ' Nothing ticked: refused once confirmed.
+                                               Answers.Enqueue(DialogResult.Yes)
+                                               Press(oUC, "BtnProcess")
+                                               Assert.Equal({MYLanguage.Str_ConfirmTranProcess, MYLanguage.Str_SelectItemToRun}, Messages.ToArray())
+                                               For Each product As String In {"CSH", "BND"}
+                                                   uploads.Select("qProductType = '" & product & "'")(0)("iProcess") = 1
+                                               Next
+                                               Answers.Enqueue(DialogResult.Yes)
+                                               Press(oUC, "BtnProcess")
+                                               Assert.Equal(MYLanguage.Str_TranProcessCompleted, Messages.Last())
+                                               Dim lines As String() = Find(Of ListBoxControl)(oUC, "ListExtUpload").Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
+                                               Assert.Equal(2, lines.Length)
+                                               Assert.StartsWith("CSH: ", lines(0))
+                                               Assert.StartsWith("BND: ", lines(1))
+                                               Assert.EndsWith("of cycle 0.", lines(1))
+                                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeveloperTestMakesAKeyRefusesAWrongPinAndShowsASetting()
+        SignIn()
+        Dim f As New FormDeveloper()
+        Dim keys As New List(Of String)
+        OpenDialog(f, Sub()
+                          For n As Integer = 1 To 2
+                              Press(f, "SimpleButton8")
+                              keys.Add(Convert.ToString(Find(Of TextEdit)(f, "txtKey").EditValue))
+                          Next
+                          Find(Of TextEdit)(f, "txtOTP").Text = "12345x"
+                          Press(f, "SimpleButton7")
+                          Press(f, "SimpleButton9")
+                      End Sub)
+        ' A 20-byte key reads as 32 base-32 letters, a new one each time.
+        Assert.All(keys, Sub(k) Assert.Matches("^[A-Z2-7]{32}$", k))
+        Assert.NotEqual(keys(0), keys(1))
+        Assert.Equal({"Failed", "https://api.example.test/rsp/active"}, Messages.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub AdHocGenerationGeneratesBondMaturityOnceItsFieldsAreFilled()
+        SignIn()
+        Dim oUC As New UcRPAd_HocGeneration
+        Tab(oUC, "Ad Hoc Generation", Sub()
+                                          Find(Of ComboBoxEdit)(oUC, "cboGenerateType").SelectedIndex = 1
+                                          ' No cycle, fund or bond chosen: refused without a run.
+                                          Press(oUC, "btnGenerate")
+                                          Assert.Empty(Messages)
+                                          Assert.True(Find(Of Button)(oUC, "btnGenerate").Enabled)
+                                          Find(Of ComboBoxEdit)(oUC, "cboStockCycle").SelectedIndex = 0
+                                          Pick(oUC, "cmbFundCode", "%%")
+                                          Pick(oUC, "cmbStockCode", "MGS2030")
+                                          Dim runDate As Date = Find(Of DateEdit)(oUC, "dtpStartdate").DateTime
+                                          Press(oUC, "btnGenerate")
+                                          Assert.Single(Messages)
+                                          Assert.StartsWith("GenerateBndMaturity: ", Messages(0))
+                                          Assert.EndsWith(" holding(s) processed for " & runDate.ToString("dd-MMM-yyyy", Globalization.CultureInfo.InvariantCulture) & ".", Messages(0))
+                                      End Sub)
+    End Sub
+
     ' ---- Helpers ----
 
     ''' <summary>Opens the screen in a tab as its ribbon handler does; message boxes the screen shows while it

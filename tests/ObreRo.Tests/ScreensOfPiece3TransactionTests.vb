@@ -204,33 +204,6 @@ Public Class ScreensOfPiece3TransactionTests
                                     End Sub)
     End Sub
 
-
-    <Fact>
-    Public Sub ProbeH19c()
-        SignIn()
-        Dim report As New List(Of String)
-        Dim makers As New List(Of Func(Of Control)) From {
-            Function() New UcRPRollTransaction, Function() New UcRPSimpleSettlement, Function() New UcRPCorpEvtDeclaration,
-            Function() New UcRPManualJournalEntryScr, Function() New UCRPRepoUpliftmentScr, Function() New UCRCBoCashDealEntry,
-            Function() New UCRPCashCurrencyTransfer, Function() New UcRPCashCapitalTrn, Function() New UcRPEQTDealEntryScr}
-        For Each m In makers
-            Dim name As String = "?"
-            Try
-                Dim c As Control = m()
-                name = c.GetType().Name
-                Tab(c, name, Sub()
-                                 Application.DoEvents()
-                                 Diagnostics.Process.Start("import", "-window root /tmp/h19c-" & name & ".png").WaitForExit()
-                             End Sub)
-                report.Add(name & ": OK " & String.Join(" | ", Messages))
-            Catch ex As Exception
-                report.Add(name & ": " & ex.ToString().Substring(0, Math.Min(1500, ex.ToString().Length)) & " || " & String.Join(" | ", Messages))
-            End Try
-        Next
-        IO.File.WriteAllLines("/tmp/h19c-probe.txt", report)
-    End Sub
-
-
     <Fact>
     Public Sub ManualJournalTakesBalancedLedgerLinesOnlyAndSavesThemAsOneJournal()
         SignIn()
@@ -288,10 +261,175 @@ Public Class ScreensOfPiece3TransactionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub RepoUpliftmentListsUnmaturedPlacementsAndUpliftsTheOneTickedAtTheRateEntered()
+        SignIn()
+        Dim oUC As New UCRPRepoUpliftmentScr
+        Tab(oUC, "Repo Upliftment", Sub()
+                                        Dim grid As GridControl = Find(Of GridControl)(oUC, "gcMMUpliftTrn")
+                                        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+                                        ' Repos are listed first; deposits when Fixed Deposit is chosen.
+                                        Assert.Equal(New String() {"RPH19C01", "RPH19C02"}, Column(grid, "qMasterID").ToArray())
+                                        Find(Of RadioGroup)(oUC, "rgMMType").SelectedIndex = 1
+                                        Assert.Equal(New String() {"FDH19C01"}, Column(grid, "qMasterID").ToArray())
+                                        Find(Of RadioGroup)(oUC, "rgMMType").SelectedIndex = 0
+
+                                        ' Nothing ticked: nothing is uplifted.
+                                        Press(oUC, "btnSaveUplift")
+                                        Assert.Contains(MYLanguage.Str_NoRecordSelected, Messages)
+
+                                        ' Ticking a repo brings in its rate (in percent) and the interest accrued.
+                                        TickCell(grid, 0, "chkUplift")
+                                        Assert.Equal(3.15D, Math.Round(CDec(Find(Of CalcEdit)(oUC, "calcIntRate").Value), 4))
+                                        Assert.Equal(120.5D, CDec(Find(Of CalcEdit)(oUC, "CalcIntReceive").Value))
+                                        Find(Of CalcEdit)(oUC, "calcIntRate").Value = 2.5D
+                                        Find(Of CalcEdit)(oUC, "CalcIntReceive").Value = 150.75D
+                                        Answers.Enqueue(DialogResult.Yes)
+                                        Press(oUC, "btnSaveUplift")
+                                        Assert.Contains("Upliftment Done", Messages)
+                                        Dim uplifted As DataRow = StoreRows("v_BoAAAPositionMstHst").Single(Function(r) Convert.ToString(r("qMasterID")) = "RPH19C01")
+                                        Assert.Equal(0.025D, Math.Round(Convert.ToDecimal(uplifted("PurchaseYTM")), 6))
+                                        Assert.Equal(150.75D, Convert.ToDecimal(uplifted("AccruedInterest")))
+                                        Assert.Equal(bizDate.Date, CDate(uplifted("MaturityDate")).Date)
+                                        ' Listed again, the uplifted repo is gone.
+                                        Assert.Equal(New String() {"RPH19C02"}, Column(grid, "qMasterID").ToArray())
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CorporateEventDeclarationRefusesADividendWithNoTaxRateAndSavesTheNewEventNumbered()
+        SignIn()
+        Dim oUC As New UcRPCorpEvtDeclaration
+        Dim remark As String = "H19C dividend " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Tab(oUC, "Corporate Event Declaration Screen", Sub()
+                                                           Find(Of CheckEdit)(oUC, "ChkNewEvt").Checked = True
+                                                           Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbStock").SetMyValue("1155")
+                                                           Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbTranCode").SetMyValue("DV")
+                                                           Find(Of DateEdit)(oUC, "dtExDate").DateTime = #1/15/2027#
+                                                           Find(Of TextEdit)(oUC, "txtDividendRate").Text = "12.5"
+                                                           Find(Of MemoEdit)(oUC, "MemoEditRemarks").Text = remark
+                                                           ' A dividend with no tax rate is refused.
+                                                           Press(oUC, "BtnCorpSave")
+                                                           Assert.Contains(MYLanguage.Str_PlsProvideTaxRate, Messages)
+                                                           Assert.DoesNotContain(StoreRows("BoEqtEvtDeclareTrn"), Function(r) Convert.ToString(r("Remarks")) = remark)
+
+                                                           Find(Of TextEdit)(oUC, "txtTax").Text = "24"
+                                                           ' Saved; not generated now.
+                                                           Answers.Enqueue(DialogResult.OK)
+                                                           Answers.Enqueue(DialogResult.No)
+                                                           Press(oUC, "BtnCorpSave")
+                                                           Dim saved As DataRow = StoreRows("BoEqtEvtDeclareTrn").Single(Function(r) Convert.ToString(r("Remarks")) = remark)
+                                                           Dim id As String = Convert.ToString(saved("qEvtDeclareID"))
+                                                           Assert.StartsWith("EVD", id)
+                                                           Assert.Contains(MYLanguage.Str_Record & " " & id & " " & MYLanguage.Str_HasBeenSucSaved, Messages)
+                                                           Assert.Equal("1155", Convert.ToString(saved("qStockCode")))
+                                                           Assert.Equal("DV", Convert.ToString(saved("qTrnCode")))
+                                                           Assert.Equal(12.5D, Convert.ToDecimal(saved("DivRate")))
+                                                           Assert.Equal(24D, Convert.ToDecimal(saved("TaxRate")))
+                                                           Assert.Equal(#1/15/2027#, CDate(saved("ExecuteDate")).Date)
+                                                           ' The settlement currency, left empty, is the stock's.
+                                                           Assert.Equal("MYR", Convert.ToString(saved("SettleCurr")))
+                                                           Assert.Equal("F", Convert.ToString(saved("Uploaded")))
+                                                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SimpleSettlementListsTheUnsettledTradesAndSettlesTheOneTickedOnceAPaymentModeIsChosen()
+        SignIn()
+        Dim oUC As New UcRPSimpleSettlement
+        Dim eodDone As DataRow = StoreRows("_Setting").First(Function(r) Convert.ToString(r("S_Name")) = "EODCompleted_OP_UW")
+        Dim eodBefore As Object = eodDone("S_Value")
+        Try
+            eodDone("S_Value") = "True"
+            Tab(oUC, "Simple Settlement Screen", Sub()
+                                                     Dim grid As GridControl = Find(Of GridControl)(oUC, "gcUnsettleTran")
+                                                     Pick(oUC, "CmbProductType", "EQT")
+                                                     Press(oUC, "btnListTran")
+                                                     Dim listed As List(Of String) = Column(grid, "qEventTrxID")
+                                                     Assert.Contains("STLH19C01", listed)
+                                                     Assert.Contains("STLH19C02", listed)
+                                                     Assert.All(Column(grid, "qProductType"), Sub(p) Assert.Equal("EQT", p))
+
+                                                     Dim row As Integer = listed.IndexOf("STLH19C02")
+                                                     TickCell(grid, row, "Selection")
+                                                     ' No payment mode: nothing is settled.
+                                                     Press(oUC, "btnSaveSett")
+                                                     Assert.Contains(MYLanguage.Str_PaymentModeEmpty, Messages)
+                                                     Assert.Contains(StoreRows("pv_BoAAAPositionTrnSelectUnSettleTrn"), Function(r) Convert.ToString(r("qEventTrxID")) = "STLH19C02")
+
+                                                     Pick(oUC, "cmbPayMode", "PAYMEN01")
+                                                     Press(oUC, "btnSaveSett")
+                                                     Assert.Contains(String.Format(MYLanguage.Str_TotalSettledRecords, 1), Messages)
+                                                     ' Listed again, the settled trade is gone and the other stays.
+                                                     Assert.DoesNotContain("STLH19C02", Column(grid, "qEventTrxID"))
+                                                     Assert.Contains("STLH19C01", Column(grid, "qEventTrxID"))
+                                                 End Sub)
+        Finally
+            eodDone("S_Value") = eodBefore
+        End Try
+    End Sub
+
     ' ---- Helpers ----
 
     ''' <summary>Opens the screen in a tab as its ribbon handler does; message boxes the screen shows while it
     ''' loads (before the tab host is shown) are closed and recorded too.</summary>
+    <Fact>
+    Public Sub TheTransferInOutButtonsOpenTheScreenInTheProductOfTheirTab()
+        Dim main = MainWindowTests.StartMainWindow()
+        Dim products As New List(Of String)
+        RunMainWindow(main, Sub()
+                                Dim tabs = Find(Of DevExpress.XtraTab.XtraTabControl)(main.MdiChildren.Single(Function(f) f.Name = "FormRadarPortFolioMain"), "XtcPortFolio")
+                                For Each name As String In {"BtnRPBndTransferInOut", "BtnRPEqtTransferInOut", "BtnRPCshTransferInOut"}
+                                    main.RibbonControl.Items.Cast(Of DevExpress.XtraBars.BarItem)().Single(Function(i) i.Name = name).PerformClick()
+                                    Dim screen As Control = tabs.SelectedTabPage.Controls(0)
+                                    products.Add(tabs.SelectedTabPage.Text & ":" & Find(Of RadioGroup)(screen, "rgProductType").SelectedIndex & ":" & Find(Of Control)(screen, "grpBondDetails").Visible & ":" & Find(Of Control)(screen, "grpMM").Visible)
+                                Next
+                            End Sub)
+        ' Bond (index 0) shows the bond details, equity the ETF layout (1), cash the money market one (2).
+        Assert.Equal({"Bond Transfer In and Out:0:True:False", "Equity Transfer In and Out:1:False:False", "Cash Transfer In and Out:2:False:True"}, products)
+    End Sub
+
+    <Fact>
+    Public Sub EquityDealEntryRefusesADealMissingItsFieldsAndStagesAPurchaseForUpload()
+        SignIn()
+        Dim oUC As New UcRPEQTDealEntryScr
+        Tab(oUC, "Equity Deal Entry Screen", Sub()
+                                                 Dim deals As DataTable = CType(Find(Of GridControl)(oUC, "GridMst").DataSource, DataTable)
+                                                 ' Nothing chosen: the deal is not staged.
+                                                 Press(oUC, "BtnSaveToGrid")
+                                                 Assert.Equal(0, deals.Rows.Count)
+
+                                                 Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Purchase"
+                                                 Pick(oUC, "CmbFundCode", "FUND02")
+                                                 Pick(oUC, "CmbStockCode", "5347")
+                                                 Pick(oUC, "CmbBrokerCode", "BRK01")
+                                                 Pick(oUC, "CmbCustodian", "CUST01")
+                                                 Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue = 1000D
+                                                 Find(Of TextEdit)(oUC, "TxtPrice").EditValue = 2.5D
+                                                 Press(oUC, "BtnSaveToGrid")
+                                                 Dim staged As DataRow = deals.Rows.Cast(Of DataRow)().Single()
+                                                 Assert.Equal("SP", Convert.ToString(staged("qTrnCode")))
+                                                 Assert.Equal("FUND02|5347|BRK01|Pending Upload", String.Join("|", staged("qFundCode"), staged("qStockCode"), staged("qCPCode"), staged("Status")))
+                                                 Assert.Equal(1000D, Convert.ToDecimal(staged("UnitFaceValue")))
+                                                 Assert.NotEqual("", Convert.ToString(staged("qEventTrxID")))
+                                             End Sub)
+    End Sub
+
+    Private Shared Sub RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action)
+        Dim closeWarning As New Timer With {.Interval = 100}
+        AddHandler closeWarning.Tick, Sub()
+                                          For Each warning As FormWarningMessage In Application.OpenForms.OfType(Of FormWarningMessage)().ToArray()
+                                              If warning.Visible Then warning.BtnOK.PerformClick()
+                                          Next
+                                      End Sub
+        closeWarning.Start()
+        Answers.Enqueue(DialogResult.Yes)
+        RunModal(main, stepOnMain)
+        StopDashboard(main)
+        closeWarning.Stop()
+        Answers.Clear()
+    End Sub
+
     Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
         Dim loading As Boolean = True
         Dim closer As New Timer With {.Interval = 100}
@@ -336,7 +474,6 @@ Public Class ScreensOfPiece3TransactionTests
         Assert.Equal(value, combo.EditValue)
     End Sub
 
-
     ''' <summary>Keys the text into a look-up (its handler loads the list of what matches), then picks the value from that list.</summary>
     Private Shared Sub ListAndPick(ByVal root As Control, ByVal name As String, ByVal value As Object)
         Dim combo As LookUpEdit = Find(Of LookUpEdit)(root, name)
@@ -345,6 +482,16 @@ Public Class ScreensOfPiece3TransactionTests
         Assert.NotNull(combo.Properties.GetDataSourceRowByKeyValue(value))
         combo.EditValue = value
         Assert.Equal(value, combo.EditValue)
+    End Sub
+
+    ''' <summary>Ticks a check cell of the grid as the user does (the grid's own table takes the value).</summary>
+    Private Shared Sub TickCell(ByVal grid As GridControl, ByVal rowHandle As Integer, ByVal field As String)
+        Dim table As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+        Dim column As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TypeOf c.Tag Is Columns.GridColumn AndAlso CType(c.Tag, Columns.GridColumn).FieldName = field)
+        table.Focus()
+        table.CurrentCell = table(column.Index, rowHandle)
+        table(column.Index, rowHandle).Value = True
+        Application.DoEvents()
     End Sub
 
     ''' <summary>Types the text into the look-up's box and leaves it, as a user keying a code in.</summary>

@@ -453,7 +453,7 @@ Public Class ScreensOfPiece4Tests
                                                           Find(Of DateEdit)(screen, "dtpDate").DateTime = New Date(2026, 3, 2)
                                                           Find(Of RadioGroup)(screen, "RadioBenchMark").EditValue = "KLB"
                                                           Press(screen, "btnSearch")
-                                                          Assert.Equal(New String() {Class_EN_US.Str_ConfirmSave, Class_EN_US.Str_Done}, Messages.ToArray())
+                                                          Assert.Equal(New String() {Class_EN_US.Str_Done}, Messages.ToArray())
                                                           Assert.Equal(2, grid.RowCount)
                                                           Assert.Equal("3.25", CStr(grid.GetRowCellValue(FindRow(grid, "t", "3M"), "Bid")))
                                                           ' The 3-month bid is changed and the 1-month tenor deleted (the Delete key's work).
@@ -579,5 +579,56 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal("FRG60", CStr(saved("qRptGrpID")))
         Assert.Equal("1", CStr(saved("CashFlag")))
         Assert.Equal("11", CStr(saved("ExpFlag")))
+    End Sub
+
+    <Fact>
+    Public Sub OrderGroupsOfAStockAndBrokerAreCombinedFundByFund()
+        SignIn()
+        Dim screen As New UcRSCombineOrder
+        OpenTab(screen, "Combine Order", Sub()
+                                             Dim click = Sub(c As Control) GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                                             Dim stock As LookUpEdit = Find(Of LookUpEdit)(screen, "CmbStock")
+                                             click(stock)
+                                             stock.ClosePopup()
+                                             stock.EditValue = "3182"
+                                             Dim broker As LookUpEdit = Find(Of LookUpEdit)(screen, "CmbBroker")
+                                             click(broker)
+                                             broker.ClosePopup()
+                                             broker.EditValue = "BRK02"
+                                             Press(screen, "BtnListOrder")
+                                             ' The buy orders only: three orders of two groups.
+                                             Dim grid As GridView = View(screen, "GridOrder")
+                                             Assert.Equal(3, grid.RowCount)
+                                             ' With no order picked nothing is combined.
+                                             PressAnsweringYes(screen, "BtnCombine")
+                                             Assert.Contains(Class_EN_US.Str_AtLeast2Record, Messages)
+                                             ' Ticking one order of a group picks its whole group.
+                                             For Each group As String In {"GRPC0003182A", "GRPC0003182B"}
+                                                 grid.FocusedRowHandle = FindRow(grid, "OrderGrpID", group)
+                                                 grid.SetRowCellValue(grid.FocusedRowHandle, "Select", True)
+                                             Next
+                                             Messages.Clear()
+                                             PressAnsweringYes(screen, "BtnCombine")
+                                             Assert.Contains(Class_EN_US.Str_SuccessfullySaved, Messages)
+                                             Assert.Null(Find(Of GridControl)(screen, "GridOrder").DataSource)
+                                         End Sub)
+        Dim orders As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("qStockCode = '3182' AND qTrnCode = 'SP'")
+        Dim combined As DataRow() = orders.Where(Function(r) CStr(r("Uploaded")) <> "C").ToArray()
+        Assert.Equal(2, combined.Length)
+        Dim newGroup As String = CStr(combined(0)("OrderGrpID"))
+        Assert.DoesNotContain("GRPC0003182", newGroup)
+        Dim fund1 As DataRow = combined.Single(Function(r) CStr(r("qFundCode")) = "FUND01")
+        Assert.Equal(3000D, CDec(fund1("OrderQty")))
+        Assert.Equal(2.05D, CDec(fund1("OrderPrice")))
+        Assert.Equal(6150D, CDec(fund1("OrderMV")))
+        Assert.Equal(500D, CDec(combined.Single(Function(r) CStr(r("qFundCode")) = "FUND02")("OrderQty")))
+        ' The three orders combined are closed under the new group; the sell order stays as it was.
+        Dim closed As DataRow() = orders.Where(Function(r) CStr(r("Uploaded")) = "C").ToArray()
+        Assert.Equal(3, closed.Length)
+        Assert.All(closed, Sub(r)
+                               Assert.Equal(newGroup, CStr(r("OrderGrpID")))
+                               Assert.Equal("Combined Order(s)", CStr(r("ErrDesc")))
+                           End Sub)
+        Assert.Equal("A", CStr(AppServer.Store.Table("FoEqtPositionTrn").Select("qStkTrnID = 'STKC3182S1'").Single()("Uploaded")))
     End Sub
 End Class

@@ -429,29 +429,116 @@ Public Class ScreensOfPiece5Tests
         Assert.Empty(Messages)
     End Sub
 
+    ' CASH > Non-Omnibus Placement Editing: Load Placement lists the placements maturing on the chosen date
+    ' with each fund's cash left and the interest due; a changed injection recomputes them; a selected
+    ' placement its fund's cash can't cover is refused, one over its cash limit is held as a breach,
+    ' one within both is saved and listed again.
     <Fact>
-    Public Sub SurveyH21b()
+    Public Sub NonOmnibusPlacementEditingSavesTheChangedPlacement()
         SignIn()
-        Dim log As New Text.StringBuilder
-        For Each maker As Func(Of Control) In New Func(Of Control)() {
-                Function() New UcRCFoCashPlacementEdit, Function() New UcRCOmnibusPlacementEdit, Function() New UCRCOmnibusPlacement,
-                Function() New UcRCCashProposedDeal, Function() New UCRCFundBankDetails, Function() New UCRBBondOrder,
-                Function() New UcUTFEntry, Function() New UCRRReportListSetting, Function() New UCRRExcelReport2}
-            Dim UC As Control = Nothing
-            Try
-                UC = maker()
-                OpenTab(UC, UC.GetType().Name, Sub()
-                                                   For i As Integer = 1 To 20
-                                                       Application.DoEvents()
-                                                       Threading.Thread.Sleep(20)
-                                                   Next
-                                                   Process.Start("import", "-window root /tmp/h21b-" & UC.GetType().Name & ".png").WaitForExit()
-                                               End Sub)
-                log.AppendLine(UC.GetType().Name & ": " & String.Join(" || ", Messages))
-            Catch ex As Exception
-                log.AppendLine(If(UC Is Nothing, "?", UC.GetType().Name) & " FAILED " & ex.ToString())
-            End Try
-        Next
-        IO.File.WriteAllText("/tmp/h21b-survey.txt", log.ToString())
+        Dim UC As New UcRCFoCashPlacementEdit
+        OpenTab(UC, "Non-Omnibus Placement Editing",
+                Sub()
+                    Dim placementDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtMaturityDate")
+                    placementDate.DateTime = New Date(2027, 3, 18)
+                    Press(UC, "btnLoadAll")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgNoPlacementRecord, Messages)
+
+                    placementDate.DateTime = New Date(2027, 3, 17)
+                    Press(UC, "btnLoadAll")
+                    Dim view As GridView = ViewOf(UC, "GridControl1")
+                    Assert.Equal({"P5PLC02", "P5PLC01"}, Listed(view, "qCshTrnID").ToArray())
+                    Assert.Equal(400000D, CDec(view.GetRowCellValue(1, "CashLeft")))
+                    Assert.Equal(328.77D, CDec(view.GetRowCellValue(1, "InterestDue")))
+
+                    view.SetRowCellValue(1, "Injection", 20000)
+                    Assert.Equal(120000D, CDec(view.GetRowCellValue(1, "Total")))
+                    Assert.Equal(380000D, CDec(view.GetRowCellValue(1, "CashLeft")))
+                    Assert.Equal(394.52D, CDec(view.GetRowCellValue(1, "InterestDue")))
+
+                    view.SetRowCellValue(0, "Selection", True)
+                    Messages.Clear()
+                    Press(UC, "btnSave")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgBankBalanceGreaterZero, Messages)
+                    Assert.Equal("100000", CStr(StoreRows("FoCshPositionTrn", "qCshTrnID", "P5PLC01")(0)("FaceValue")))
+
+                    view.SetRowCellValue(0, "Selection", False)
+                    view.SetRowCellValue(1, "Selection", True)
+                    view.SetRowCellValue(1, "Injection", 60000)
+                    Press(UC, "btnSave")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgCashBreach, Messages)
+                    Assert.True(CBool(view.GetRowCellValue(1, "Breach")))
+                    Assert.Equal("100000", CStr(StoreRows("FoCshPositionTrn", "qCshTrnID", "P5PLC01")(0)("FaceValue")))
+
+                    view.SetRowCellValue(1, "Injection", 20000)
+                    Press(UC, "btnSave")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgTotal & "1" & FendarenMultilingual.Class_EN_US.Str_MsgEditedSuccessful, Messages)
+                    Assert.Equal(120000.0, CDbl(view.GetRowCellValue(Listed(view, "qCshTrnID").IndexOf("P5PLC01"), "Total")))
+                End Sub)
+        Dim saved As DataRow = StoreRows("FoCshPositionTrn", "qCshTrnID", "P5PLC01").Single()
+        Assert.Equal(120000.0, CDbl(saved("FaceValue")))
+        Assert.Equal(-120000.0, CDbl(saved("Proceed")))
+        Assert.Equal("FP", CStr(saved("qTrnCode")))
+    End Sub
+
+    ' CASH > Propose Deal: Load Maturity asks for the value date and currency; it lists the cash placements
+    ' maturing on the value date, each with the profit earned to that date, the sum to roll over and the
+    ' financial institution of its cash account; a date with none says so.
+    <Fact>
+    Public Sub ProposeDealListsTheMaturingPlacementsWithTheirProfit()
+        SignIn()
+        Dim UC As New UcRCCashProposedDeal
+        OpenTab(UC, "Propose Deal",
+                Sub()
+                    Dim valueDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtValueDate")
+                    Dim currency As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbCurrencyCode")
+                    currency.SetMyValue("")
+                    Press(UC, "btnLoadAll")
+                    Assert.Contains("Please insert Value Date and Currency Code.", Messages)
+
+                    currency.SetMyValue("MYR")
+                    valueDate.DateTime = New Date(2027, 4, 19)
+                    Press(UC, "btnLoadAll")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgNoMaturityRecord, Messages)
+
+                    valueDate.DateTime = New Date(2027, 4, 16)
+                    Press(UC, "btnLoadAll")
+                    Dim view As GridView = ViewOf(UC, "GridControl1")
+                    Dim masters As List(Of String) = Listed(view, "qMasterID")
+                    Assert.Equal({"P5MAT01", "P5MAT02"}, masters.OrderBy(Function(m) m).ToArray())
+                    Dim first As Integer = masters.IndexOf("P5MAT01")
+                    Assert.Equal(600D, CDec(view.GetRowCellValue(first, "LastProfit")))
+                    Assert.Equal(100600D, CDec(view.GetRowCellValue(first, "Total")))
+                    Assert.Equal(150D, CDec(view.GetRowCellValue(masters.IndexOf("P5MAT02"), "LastProfit")))
+                    Assert.Equal("CPP5", CStr(view.GetRowCellValue(first, "FinancialInstitution")))
+                    Assert.Equal("FDP", CStr(view.GetRowCellValue(first, "CashType")))
+                    Assert.Equal(3.65D, CDec(view.GetRowCellValue(first, "Rate")))
+                End Sub)
+    End Sub
+
+    ' CASH > Omnibus Placement Editing: Load Placement lists the placements maturing on the chosen date, each
+    ' with its fund's cash available and what is left after it; a date with none says so.
+    <Fact>
+    Public Sub OmnibusPlacementEditingListsThePlacementsWithTheCashLeft()
+        SignIn()
+        Dim UC As New UcRCOmnibusPlacementEdit()
+        OpenTab(UC, "Omnibus Placement Editing",
+                Sub()
+                    Dim placementDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtMaturityDate")
+                    placementDate.DateTime = New Date(2027, 3, 18)
+                    Press(UC, "btnLoadAll")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_NoDataFound, Messages)
+
+                    placementDate.DateTime = New Date(2027, 3, 24)
+                    Press(UC, "btnLoadAll")
+                    Dim view As GridView = ViewOf(UC, "gcDetail")
+                    Dim ids As List(Of String) = Listed(view, "qCshTrnID")
+                    Assert.Equal({"P5PLC03", "P5PLC04"}, ids.OrderBy(Function(t) t).ToArray())
+                    Dim fund04 As Integer = ids.IndexOf("P5PLC03")
+                    Assert.Equal(500000D, CDec(view.GetRowCellValue(fund04, "CashAvailable")))
+                    Assert.Equal(420000D, CDec(view.GetRowCellValue(fund04, "CashLeft")))
+                    Assert.Equal(4D, CDec(view.GetRowCellValue(fund04, "Rate")))
+                    Assert.Equal(-29999D, CDec(view.GetRowCellValue(ids.IndexOf("P5PLC04"), "CashLeft")))
+                End Sub)
     End Sub
 End Class

@@ -566,7 +566,8 @@ Public Class ScreensOfPiece6Tests
     End Sub
     ' Portfolio > Bond LCDNCD Process Flow: the bond picked shows its name and dates; an LCD moved more
     ' than 3 months asks first and, cancelled, stays on the page; dates moved within 3 months go on to
-    ' the coupons (none: no reversal date), and Process stores the new LCD and NCD on the bond.
+    ' the coupons (none: no reversal date), and Process on the result page stores the new LCD and NCD
+    ' on the bond.
     <Fact>
     Public Sub BondLcdNcdIsChangedThroughTheWizard()
         SignIn()
@@ -590,6 +591,7 @@ Public Class ScreensOfPiece6Tests
                                   nextButton.PerformClick()
                                   pageAfterNext = frmLCDNCD.WCBondLCDNCD.SelectedPage.Name
                                   Assert.False(frmLCDNCD.DTPReversalDate.Enabled)
+                                  nextButton.PerformClick()
                                   frmLCDNCD.btnProcess.PerformClick()
                               End Sub)
         Assert.Equal("Wizard Sample Bond", nameShown)
@@ -601,5 +603,159 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(New Date(2027, 4, 15), CDate(bond("NCD")))
         Assert.Equal(2, Messages.Count)
         Assert.Equal("Update Bond LCD NCD Done.", Messages.Last())
+    End Sub
+    ' Loan > Transaction: a fund picked before the loan account is refused and cleared; a drawdown on
+    ' an account takes the account's currency and rate, pays out the principal and interest less the
+    ' expenses, and Save records it as a loan event of the account.
+    <Fact>
+    Public Sub LoanDrawdownIsSaved()
+        SignIn()
+        Dim remark As String = "Drawdown " & DateTime.Now.ToString("HHmmssfff")
+        Dim uc As New UcRLLoanTransaction
+        Dim fundAfterRefusal As String = Nothing
+        Dim currency As String = Nothing
+        Dim rate As Decimal
+        Dim netProceed As Decimal
+        OpenTab(uc, "Loan Transaction", Sub()
+                                            uc.cmbFundCode.SetMyValue("FUND01")
+                                            fundAfterRefusal = CStr(uc.cmbFundCode.EditValue)
+                                            uc.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                            currency = uc.txtCurrCode.Text
+                                            rate = uc.calcIntRate.Value
+                                            uc.cmbFundCode.SetMyValue("FUND01")
+                                            uc.dtpTradeDate.EditValue = New Date(2026, 11, 2)
+                                            uc.calcPrincipalAmt.Value = 1000000D
+                                            uc.calcInterestAmt.Value = 5000D
+                                            uc.calcExpenses.Value = 200D
+                                            netProceed = uc.calcSCNetProceed.Value
+                                            uc.mmRemarks.Text = remark
+                                            uc.btnSave.PerformClick()
+                                            Assert.Equal(0D, uc.calcPrincipalAmt.Value)
+                                        End Sub)
+        Assert.Equal("", fundAfterRefusal)
+        Assert.Equal("USD", currency)
+        Assert.Equal(4D, rate)
+        Assert.Equal(-1004800D, netProceed)
+        Dim saved As DataRow = Assert.Single(AppServer.Store.Table("BoAAAPositionTrn").Select("Remarks = '" & remark & "'"))
+        Assert.Equal("LD", CStr(saved("qTrnCode")))
+        Assert.Equal("LOANAC02", CStr(saved("ContractNote")))
+        Assert.Equal("FUND01", CStr(saved("qFundCode")))
+        Assert.Equal(New Date(2026, 11, 2), CDate(saved("AccDate")))
+        Assert.Equal(1000000D, CDec(saved("UnitFaceValue")))
+        Assert.Equal(-1004800D, CDec(saved("SCNetProceed")))
+        Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!"}, Messages.ToArray())
+    End Sub
+    ' Loan > Approval: List shows the applications pending or rejected applied for within the dates,
+    ' with the borrower's name, and sums them by status; Reject answered No leaves the focused one
+    ' pending, answered Yes rejects it.
+    <Fact>
+    Public Sub LoanApplicationIsRejected()
+        SignIn()
+        Dim uc As New UcRLAppApproval
+        Dim listed As List(Of DataRow) = Nothing
+        Dim pendingSum As DataRow = Nothing
+        Dim statusAfterNo As String = Nothing
+        Dim afterYes As DataRow = Nothing
+        Dim codes As Func(Of List(Of String)) = Function() CType(uc.gcLoanApp.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qLoanAccCode"))).ToList()
+        ' the Reject button of the grid's row, as the grid raises its click
+        Dim clickReject As Action = Sub() GetType(DevExpress.XtraEditors.Repository.RepositoryItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.btnReject, {uc.btnReject, EventArgs.Empty})
+        OpenTab(uc, "Loan Approval", Sub()
+                                         uc.dtpAppStartDate.EditValue = New Date(2026, 8, 1)
+                                         uc.dtpAppEndDate.EditValue = New Date(2026, 8, 5)
+                                         uc.btnList.PerformClick()
+                                         listed = CType(uc.gcLoanApp.DataSource, DataTable).Copy().Rows.Cast(Of DataRow)().ToList()
+                                         pendingSum = CType(uc.gcLoanAppSum.DataSource, DataTable).Copy().Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("LoanDetail")) = "Pending")
+                                         uc.gvLoanApp.FocusedRowHandle = codes().IndexOf("LOANAP96")
+                                         Answers.Enqueue(DialogResult.No)
+                                         clickReject()
+                                         statusAfterNo = CStr(AppServer.Store.Table("BoLonApplicationSdf").Select("qLoanAccCode = 'LOANAP96'")(0)("Status"))
+                                         Answers.Enqueue(DialogResult.Yes)
+                                         clickReject()
+                                         afterYes = CType(uc.gcLoanApp.DataSource, DataTable).Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("qLoanAccCode")) = "LOANAP96")
+                                     End Sub)
+        Dim mine As DataRow = Assert.Single(listed)
+        Assert.Equal("LOANAP96", CStr(mine("qLoanAccCode")))
+        Assert.Equal("Pending", CStr(mine("StatusDesc")))
+        Assert.Equal(750000D, CDec(mine("LoanAmount")))
+        Assert.Equal("Lon Borrower 1", CStr(mine("BorrowerName")))
+        Assert.Equal(1, CInt(pendingSum("DataCount")))
+        Assert.Equal(750000D, CDec(pendingSum("Value")))
+        Assert.Equal("P", statusAfterNo)
+        Assert.Equal("Rejected", CStr(afterYes("StatusDesc")))
+        Assert.Equal("R", CStr(AppServer.Store.Table("BoLonApplicationSdf").Select("qLoanAccCode = 'LOANAP96'")(0)("Status")))
+        Assert.Equal({"Action cancelled!", "Loan application account code LOANAP96 rejected."}, Messages.Where(Function(m) Not m.StartsWith("Are you sure")).ToArray())
+    End Sub
+    ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
+    ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
+    ' lines do not add up to the principal is refused, one that does is saved line by line under a
+    ' new order number and the screen is cleared.
+    <Fact>
+    Public Sub LinkedNoteOrderIsSaved()
+        SignIn()
+        Dim remark As String = "LN order " & DateTime.Now.ToString("HHmmssfff")
+        Dim uc As New UcRDLNKOrder
+        Dim stockCode As String = Nothing
+        Dim orderAfterSave As String = Nothing
+        OpenTab(uc, "Linked Note Order", Sub()
+                                             uc.cmbCP.SetMyValue("CPP5")
+                                             uc.cmbSettCurr.SetMyValue("USD")
+                                             stockCode = uc.txtStockCode.Text
+                                             uc.txtTenor.Text = "90"
+                                             uc.cmbExcelBasis.SelectedIndex = 1
+                                             uc.cmbUnderlyingAsset.SetMyValue("GOLD")
+                                             uc.calcPrincipalAmt.Value = 400000D
+                                             uc.gvLNKOrder.FocusedRowHandle = 0
+                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccFundCode, "FUND01")
+                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccOrderAmount, 500000.0)
+                                             uc.mmRemakrs.Text = remark
+                                             uc.btnSave.PerformClick()
+                                             uc.calcPrincipalAmt.Value = 500000D
+                                             uc.btnSave.PerformClick()
+                                             orderAfterSave = uc.txtLnkOrderID.Text
+                                         End Sub)
+        Assert.Equal("DLN*USD*CPP5", stockCode)
+        Assert.Equal("", orderAfterSave)
+        Dim line As DataRow = Assert.Single(AppServer.Store.Table("FoLnkPositionTrn").Select("Remarks = '" & remark & "'"))
+        Assert.Equal("FUND01", CStr(line("qFundCode")))
+        Assert.Equal(500000.0, CDbl(line("OrderPrincipalAmt")))
+        Assert.Equal("DLN*USD*CPP5", CStr(line("qStockCode")))
+        Assert.Equal("USD", CStr(line("SettCurrency")))
+        Assert.Equal("GOLD", CStr(line("UnderlyingAsset")))
+        Assert.Equal("DLN", CStr(line("qDerType")))
+        Assert.NotEqual("", CStr(line("qLnkOrderID")))
+        Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, Messages.ToArray())
+    End Sub
+    ' Loan > Aging Analysis: a tenor of 0 is refused; with a tenor of 7 days the ranges read 1 - 7 to
+    ' > 28, and each account's payment (installment and interest) is aged by the days it is past due on
+    ' the value date, or shown as current when not due yet.
+    <Fact>
+    Public Sub LoanPaymentsAreAgedByTenor()
+        SignIn()
+        Dim uc As New UcRLAgingAnalysis
+        Dim afterZeroTenor As Object = "not generated"
+        Dim captions As String() = Nothing
+        Dim rows As List(Of DataRow) = Nothing
+        OpenTab(uc, "Aging Analysis", Sub()
+                                          uc.dtpValueDate.EditValue = New Date(2026, 10, 20)
+                                          uc.txtTenor.Text = "0"
+                                          uc.btnGenerate.PerformClick()
+                                          afterZeroTenor = uc.gcAgingAnalysis.DataSource
+                                          uc.txtTenor.Text = "7"
+                                          captions = {uc.gccDaysR1.Caption, uc.gccDaysR2.Caption, uc.gccDaysR5.Caption}
+                                          uc.btnGenerate.PerformClick()
+                                          rows = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                      End Sub)
+        Assert.Null(afterZeroTenor)
+        Assert.Equal({"1 - 7", "8 - 14", "> 28"}, captions)
+        Dim late As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE961")
+        Assert.Equal(10, CInt(late("DayPastDue")))
+        Assert.Equal(1800D, CDec(late("OSPmtInt")))
+        Assert.Equal(11800D, CDec(late("OvrDueRange2")))
+        Assert.Equal(0D, CDec(late("AmtNotDue")))
+        Assert.Equal("Lon Borrower 1", CStr(late("BorrowerName")))
+        Dim current As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE962")
+        Assert.Equal(0, CInt(current("DayPastDue")))
+        Assert.Equal(5310D, CDec(current("AmtNotDue")))
+        Assert.Equal(0D, CDec(current("OvrDueRange1")))
     End Sub
 End Class

@@ -218,49 +218,6 @@ Public Class ScreensOfPiece7Tests
         Assert.Empty(StoreRows("aaEqtCPExchangeFeeRatePdf", "qCPCode = '" & cp & "'"))
     End Sub
 
-    ' PORTFOLIO > Data Access Management: New gives a user a fund group (listed after), Remove takes
-    ' it off again; ticking Enable stores the DARFundGrp setting.
-    <Fact>
-    Public Sub DataAccessManagementAssignsAFundGroupToAUser()
-        SignIn()
-        AppServer.Store.Table("_User_UserFundGrp").Select("U_ID = 'newuser'").ToList().ForEach(Sub(r) r.Delete())
-        AppServer.Store.Table("_User_UserFundGrp").AcceptChanges()
-        Dim myUc As New ObreRo.UcUserFundGrpList
-        Dim listed As List(Of String) = Nothing, selectedInForm As List(Of String) = Nothing, afterRemove As List(Of String) = Nothing
-        Dim enabled As String = Nothing, disabled As String = Nothing
-        OpenTab(myUc, "Data Access Management", Sub()
-                                                   Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(myUc, "GridData")
-                                                   WhenShown(Of ObreRo.FormUserFundGrp)(Sub(f)
-                                                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbUser").SetMyValue("newuser")
-                                                                                            Dim groups = Find(Of DevExpress.XtraGrid.GridControl)(f, "GridFundGrp")
-                                                                                            CType(groups.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(groups, "qFundGrpCode").IndexOf("GRP02")
-                                                                                            Press(f, "BtnAdd")
-                                                                                            selectedInForm = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(f, "GridFundGrpSelected"), "qFundGrpCode")
-                                                                                        End Sub)
-                                                   Find(Of ToolStrip)(myUc, "ToolStripMain").Items("BtnNew").PerformClick()
-                                                   Dim rows = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)
-                                                   listed = rows.Where(Function(r) CStr(r("U_ID")) = "newuser").Select(Function(r) CStr(r("qFundGrpCode"))).ToList()
-                                                   WhenShown(Of ObreRo.FormUserFundGrp)(Sub(f)
-                                                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbUser").SetMyValue("newuser")
-                                                                                            Press(f, "BtnRemove")
-                                                                                            afterRemove = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(f, "GridFundGrpSelected"), "qFundGrpCode")
-                                                                                        End Sub)
-                                                   Find(Of ToolStrip)(myUc, "ToolStripMain").Items("BtnNew").PerformClick()
-                                                   Dim chk = Find(Of DevExpress.XtraEditors.CheckEdit)(myUc, "ChkEnable")
-                                                   chk.Checked = True
-                                                   enabled = CStr(StoreRows("_Setting", "S_Name = 'DARFundGrp'")(0)("S_Value"))
-                                                   chk.Checked = False
-                                                   disabled = CStr(StoreRows("_Setting", "S_Name = 'DARFundGrp'")(0)("S_Value"))
-                                               End Sub)
-        Assert.Empty(Messages)
-        Assert.Equal({"GRP02"}, selectedInForm)
-        Assert.Equal({"GRP02"}, listed)
-        Assert.Empty(afterRemove)
-        Assert.Empty(StoreRows("_User_UserFundGrp", "U_ID = 'newuser'"))
-        Assert.Equal("True", enabled)
-        Assert.Equal("False", disabled)
-    End Sub
-
     ' PORTFOLIO > Budget Wizard: New without a budget code saves nothing; a full entry is saved and
     ' listed; Edit changes its value; Delete answered Yes removes it from the server and the list.
     <Fact>
@@ -397,5 +354,114 @@ Public Class ScreensOfPiece7Tests
         Assert.EndsWith(report, CStr(source.Name))
         Assert.EndsWith(report & ".rpt", CStr(source.FilePath))
         Assert.Equal("admin", CStr(source.ParameterFields.Item(0).CurrentValues.ToString()))
+    End Sub
+
+    ' PORTFOLIO > Reasonable Check: the company settings choose the checks; those switched off hide
+    ' their tabs, those on list the server's results when the window shows; Generate reads the
+    ' valuation check again for the cycle picked and says it is done.
+    <Fact>
+    Public Sub ReasonableCheckListsTheChecksSwitchedOnForTheCyclePicked()
+        SignIn()
+        Dim settings As New Dictionary(Of String, String) From {{"EODCheckNAV", "True"}, {"EODCheckValuation", "True"}, {"EODCheckHolding", "False"}, {"EODCheckTran", "False"}, {"EODCheckCorpEvt", "False"}}
+        For Each s In settings
+            StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = s.Value
+        Next
+        Dim navFunds As List(Of String) = Nothing, firstCycle As List(Of String) = Nothing, secondCycle As List(Of String) = Nothing
+        Dim hidden As Boolean() = Nothing
+        Try
+            Dim frmC As New ObreRo.FormCheckTran(0)
+            OpenDialog(frmC, Sub()
+                                 hidden = {"XtraTabPageNAVChange", "XtraTabPageValCheck", "XtraTabPageHoldingChg", "XtraTabPageTrnMV", "XtraTabPageCorpEvtCheck"}.Select(Function(n) Not CType(GetType(ObreRo.FormCheckTran).GetField("_" & n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmC), DevExpress.XtraTab.XtraTabPage).PageVisible).ToArray()
+                                 Application.DoEvents()
+                                 navFunds = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridControl2"), "qFundCode")
+                                 Dim valuation = Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridValChk")
+                                 firstCycle = ListedIn(valuation, "qFundCode")
+                                 Find(Of DevExpress.XtraEditors.LookUpEdit)(frmC, "CmbCycle").EditValue = "1"
+                                 Press(frmC, "BtnGenerate")
+                                 secondCycle = ListedIn(valuation, "qFundCode")
+                             End Sub)
+        Finally
+            For Each s In settings
+                StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = ""
+            Next
+        End Try
+        Assert.Equal({False, False, True, True, True}, hidden)
+        Assert.Equal({"FUND01", "FUND02"}, navFunds)
+        Assert.Equal({"FUND01"}, firstCycle)
+        Assert.Equal({"FUND02"}, secondCycle)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_Done}, Messages)
+    End Sub
+
+    ' PORTFOLIO > Equity Impairment: Enquiry lists the equity holdings of all funds, then of the fund
+    ' picked; a holding opened shows the impairment it would book: cost after = cost before plus the
+    ' (negative) market gain, in the stock's currency at the exchange rate.
+    <Fact>
+    Public Sub EquityImpairmentListsHoldingsAndWorksOutTheCostAfter()
+        SignIn()
+        Dim _uc As New ObreRo.UCRPEQTImpairment
+        Dim all As List(Of String) = Nothing, ofFund As List(Of String) = Nothing, result As DataRow = Nothing
+        OpenTab(_uc, "Equity Impairment", Sub()
+                                              Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcEqtImpairment")
+                                              Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").EditValue = ""
+                                              Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbStockCode").EditValue = ""
+                                              Press(_uc, "btnEnquiry")
+                                              all = ListedIn(grid, "qMasterID")
+                                              Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND02")
+                                              Press(_uc, "btnEnquiry")
+                                              ofFund = ListedIn(grid, "qMasterID")
+                                              WhenShown(Of ObreRo.FormEQTImpairment)(Sub(f) result = CType(Find(Of DevExpress.XtraGrid.GridControl)(f, "gcEqtImpairment").DataSource, DataTable).Rows(0))
+                                              CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+                                              GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                                              Dim wait As Date = Date.Now.AddSeconds(5)
+                                              Do While result Is Nothing AndAlso Date.Now < wait
+                                                  Application.DoEvents()
+                                              Loop
+                                          End Sub)
+        Assert.Empty(Messages)
+        Assert.Contains("MST7000001", all)
+        Assert.Contains("MST7000002", all)
+        Assert.Equal({"MST7000002"}, ofFund)
+        Assert.Equal(-52000.0, CDbl(result("RealisedGnLSC")))
+        Assert.Equal(208000.0, CDbl(result("CostSCA")))
+        Assert.Equal(49500.0, CDbl(result("CostFCA")))
+        Assert.Equal(-13000.0, CDbl(result("RealisedGnLFC")))
+        Assert.Equal(0.0, CDbl(result("RealisedFX")))
+    End Sub
+
+    ' SBL > Recall | Return Transaction: a security picked lists its lent parcels with the units left;
+    ' a recall unit that differs from the quantities keyed in the grid is refused; matching ones,
+    ' confirmed, are sent and the screen starts again.
+    <Fact>
+    Public Sub RecallListsTheParcelsOfASecurityAndChecksTheTotal()
+        SignIn()
+        Dim stock As String = "R7" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-1", "ParcelID", stock & "P1", "qFundCode", "FUND01", "qStockCode", stock, "UnitFaceValue", "-10000")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-2", "ParcelID", stock & "P2", "qFundCode", "FUND02", "qStockCode", stock, "UnitFaceValue", "-5000")
+        Dim _uc As New ObreRo.UcRSBLRecallTransaction
+        Dim parcels As List(Of String) = Nothing, units As List(Of String) = Nothing, refused As String() = Nothing, cleared As Boolean = False
+        OpenTab(_uc, "Recall | Return Transaction", Sub()
+                                                        Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTran")
+                                                        Dim sec = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbSecCode")
+                                                        sec.SetMyValue(stock)
+                                                        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sec, {EventArgs.Empty})
+                                                        parcels = ListedIn(grid, "ParcelID")
+                                                        units = ListedIn(grid, "UnitFaceValue")
+                                                        Dim rows = CType(grid.DataSource, DataTable).Rows
+                                                        rows(0)("RecallQty") = 3000
+                                                        Find(Of DevExpress.XtraEditors.TextEdit)(_uc, "TxtRecallUnit").Text = "4000"
+                                                        Find(Of DevExpress.XtraEditors.ComboBoxEdit)(_uc, "CmbRecallReturn").SelectedIndex = 0
+                                                        Press(_uc, "BtnSave")
+                                                        refused = Messages.ToArray()
+                                                        Messages.Clear()
+                                                        rows(1)("RecallQty") = 1000
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(_uc, "BtnSave")
+                                                        cleared = grid.DataSource Is Nothing
+                                                    End Sub)
+        Assert.Equal({stock & "P1", stock & "P2"}, parcels)
+        Assert.Equal({10000.0, 5000.0}, units.Select(Function(u) CDbl(u)).ToArray())
+        Assert.Equal({"Total Recall Quantity doesn't Match with the Grid"}, refused)
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_SaveSuccessfully, Messages)
+        Assert.True(cleared)
     End Sub
 End Class

@@ -456,6 +456,238 @@ Public Class ScreensOfPiece8Tests
                                       End Sub)
     End Sub
 
+    ' ---- Portfolio: price download ----
+
+    <Fact>
+    Public Sub PriceDownloadOffersTheConfiguredExchangesAndSavesAnEditedPriceOfTheDay()
+        SignIn()
+        Dim frmTemp As New FormPriceDownload
+        Dialog(frmTemp, Sub()
+                            ' Only the exchanges of the equities set up (MY, SG) can be downloaded.
+                            Dim exchanges As CheckedListBoxControl = Find(Of CheckedListBoxControl)(frmTemp, "cblStockExchange")
+                            Assert.Equal(New String() {"MY", "SG"}, exchanges.Items.Cast(Of Controls.CheckedListBoxItem).Where(Function(i) i.Enabled).Select(Function(i) CStr(i.Value)).ToArray())
+                            Find(Of BaseEdit)(frmTemp, "dtpStartDate").EditValue = New Date(2026, 3, 10)
+                            Press(frmTemp, "BtnSearch")
+                            Dim grid As GridControl = Find(Of GridControl)(frmTemp, "gcPrice")
+                            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                            Dim shown As List(Of String) = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qStockCode")) & "/" & Convert.ToString(view.GetRowCellValue(h, "Source"))).ToList()
+                            Assert.Equal(New String() {"P8EQ1/1", "P8EQ2/1"}, shown.Where(Function(k) k.StartsWith("P8EQ")).ToArray())
+                            view.SetRowCellValue(shown.IndexOf("P8EQ2/1"), "Price", 2.75D)
+                            Answers.Enqueue(DialogResult.Yes)
+                            Press(frmTemp, "BtnSave")
+                        End Sub)
+        Dim saved As DataRow = StoreRows("aaAAAPriceSdf").Single(Function(r) Convert.ToString(r("qStockCode")) = "P8EQ2" AndAlso Convert.ToInt32(r("Source")) = 1)
+        Assert.Equal(2.75D, Convert.ToDecimal(saved("Price")))
+        Assert.NotEqual("seed", Convert.ToString(saved("KeyInBy")))
+    End Sub
+
+    ' ---- Portfolio: SPPI / ECL ----
+
+    <Fact>
+    Public Sub SPPIECLRunsTheStagingImportAndTheFailReportOfTheChosenDate()
+        SignIn()
+        Dim frmTemp As New FormSPPIECLScreen
+        Dialog(frmTemp, Sub()
+                            Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0).Date, CDate(Find(Of BaseEdit)(frmTemp, "DtBizDate").EditValue).Date)
+                            Find(Of BaseEdit)(frmTemp, "DtBizDate").EditValue = New Date(2026, 3, 31)
+                            Press(frmTemp, "BtnECLStaging")
+                            Assert.Contains("Bond ratings imported for 31-Mar-2026.", Messages)
+                            ' The SPPI pass/fail report of that day: its two tests, the failed one shown.
+                            Dim failed As String() = Nothing
+                            Dim ofDay As String() = Nothing
+                            WhenShown(Of FormSPPIPassFailReport)(Sub(report)
+                                                                     Dim grid As GridControl = Find(Of GridControl)(report, "GridData")
+                                                                     ofDay = Column(grid, "qStockCode").Where(Function(c) c.StartsWith("P8BND")).OrderBy(Function(c) c).ToArray()
+                                                                     Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                                     failed = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qStockCode"))).Where(Function(c) c.StartsWith("P8BND")).ToArray()
+                                                                 End Sub)
+                            Press(frmTemp, "BtnSPPIPassFailReport")
+                            Assert.Equal(New String() {"P8BND1", "P8BND2"}, ofDay)
+                            Assert.Equal(New String() {"P8BND2"}, failed)
+                        End Sub)
+    End Sub
+
+    ' ---- UTF: fund switch ----
+
+    <Fact>
+    Public Sub FundSwitchRefusesMissingDetailsThenSavesBothLegsAndListsThem()
+        SignIn()
+        Dim fund As String = "F" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim ucTemp As New UcUTFFundSwitch
+        Tab(ucTemp, "Fund Switch Screen", Sub()
+                                              Press(ucTemp, "btnSave")
+                                              Assert.Contains("Please insert all details(yellow textbox) before Save.", Messages)
+                                              ' Switching out of P8UTA (switch group P8SG, fee 1.5) into P8UTB.
+                                              Find(Of BaseEdit)(ucTemp, "cmbStockFrom").EditValue = "P8UTA"
+                                              Assert.Equal(1.5D, Calc(ucTemp, "CalcEditSwitchFee").Value)
+                                              Find(Of BaseEdit)(ucTemp, "CmbFundCode").EditValue = fund
+                                              Find(Of BaseEdit)(ucTemp, "CmbAgentCode").EditValue = "AGT01"
+                                              Assert.StartsWith("Total Units Available: ", Find(Of Control)(ucTemp, "LblAvailableUnit").Text)
+                                              Find(Of BaseEdit)(ucTemp, "CmbStockTo").EditValue = "P8UTB"
+                                              Calc(ucTemp, "CalcEditUnitFrom").Value = 100.456D
+                                              Assert.Equal(100.46D, Calc(ucTemp, "CalcEditUnitFrom").Value)
+                                              Calc(ucTemp, "CalcEditUnitTo").Value = 80D
+                                              Answers.Enqueue(DialogResult.OK)
+                                              Press(ucTemp, "btnSave")
+                                              Assert.Contains("Fund Switch Created", Messages)
+                                              Dim listed As List(Of String) = Column(Find(Of GridControl)(ucTemp, "GridControlFundSwitch"), "qFundCode")
+                                              Assert.Equal(2, listed.Where(Function(f) f = fund).Count())
+                                          End Sub)
+        Dim legs As DataRow() = StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) = fund).OrderBy(Function(r) Convert.ToString(r("qTrnCode"))).ToArray()
+        Assert.Equal(New String() {"UI", "UO"}, legs.Select(Function(r) Convert.ToString(r("qTrnCode"))).ToArray())
+        Assert.Equal(New String() {"P8UTB", "P8UTA"}, legs.Select(Function(r) Convert.ToString(r("qStockCode"))).ToArray())
+        Assert.Equal(80D, Convert.ToDecimal(legs(0)("TranUnit")))
+        Assert.Equal(-100.46D, Convert.ToDecimal(legs(1)("TranUnit")))
+        Assert.Equal(Convert.ToString(legs(0)("qUTFGroupID")), Convert.ToString(legs(1)("qUTFGroupID")))
+    End Sub
+
+    ' ---- UTF: unit transfer ----
+
+    <Fact>
+    Public Sub UnitTransferInRefusesAnEntryWithoutFundThenSavesTheListedTransfers()
+        SignIn()
+        Dim remark As String = "P8 transfer " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim ucTemp As New UcRPUTFTransferInOut
+        Tab(ucTemp, "UTF Transfer In and Out", Sub()
+                                                   Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridControl1")
+                                                   ' No fund chosen: the entry is refused and nothing is listed.
+                                                   Find(Of BaseEdit)(ucTemp, "cmbStockCode").EditValue = "P8UTA"
+                                                   Calc(ucTemp, "CalcUFV").Value = 1000D
+                                                   Calc(ucTemp, "CalcPrice").Value = 1.25D
+                                                   Press(ucTemp, "BtnAdd")
+                                                   Assert.Equal(1, Messages.Count)
+                                                   Assert.True(grid.DataSource Is Nothing OrElse CType(grid.DataSource, DataTable).Rows.Count = 0)
+                                                   ' Two transfers in: the amount is units times price.
+                                                   Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "FUND01"
+                                                   Assert.Equal(1250D, Calc(ucTemp, "CalcAmount").Value)
+                                                   Find(Of Control)(ucTemp, "txtRemarks").Text = remark
+                                                   Press(ucTemp, "BtnAdd")
+                                                   Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "FUND02"
+                                                   Find(Of BaseEdit)(ucTemp, "cmbStockCode").EditValue = "P8UTB"
+                                                   Calc(ucTemp, "CalcUFV").Value = 200D
+                                                   Calc(ucTemp, "CalcPrice").Value = 2D
+                                                   Find(Of Control)(ucTemp, "txtRemarks").Text = remark
+                                                   Press(ucTemp, "BtnAdd")
+                                                   Assert.Equal(New String() {"FUND01/P8UTA/UJ", "FUND02/P8UTB/UJ"}, CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("qFundCode") & "/" & r("qStockCode") & "/" & r("qTrnCode")).Cast(Of String).ToArray())
+                                                   Answers.Enqueue(DialogResult.OK)
+                                                   Press(ucTemp, "BtnSave")
+                                                   Assert.Contains("Unit Transfer Created", Messages)
+                                               End Sub)
+        Dim saved As DataRow() = StoreRows("FoUTFPositionTrn").Where(Function(r) r.Table.Columns.Contains("Remarks") AndAlso Convert.ToString(r("Remarks")) = remark).OrderBy(Function(r) Convert.ToString(r("qFundCode"))).ToArray()
+        Assert.Equal(2, saved.Length)
+        Assert.Equal("UJ", Convert.ToString(saved(0)("qTrnCode")))
+        Assert.Equal(1000D, Convert.ToDecimal(saved(0)("TranUnit")))
+        Assert.Equal(-1250D, Convert.ToDecimal(saved(0)("GrossProceed")))
+        Assert.Equal(-400D, Convert.ToDecimal(saved(1)("GrossProceed")))
+    End Sub
+
+    ' ---- Portfolio: multipurpose transaction ----
+
+    <Fact>
+    Public Sub MultipurposeValueChangeShowsTheTickedParcelAfterTheChangeAndNeedsACounterpartyToSave()
+        SignIn()
+        Dim ucTemp As New UcRPMultipurposeTran
+        Tab(ucTemp, "Multipurpose Transaction Screen", Sub()
+                                                           ' No fund or stock: the search is refused.
+                                                           Press(ucTemp, "btnSearch")
+                                                           Assert.DoesNotContain("No data found!", Messages)
+                                                           Assert.Null(Find(Of GridControl)(ucTemp, "gcHolBefore").DataSource)
+                                                           Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "P8MPF"
+                                                           Find(Of BaseEdit)(ucTemp, "cmbStockCode").EditValue = "P8MPB"
+                                                           Press(ucTemp, "btnSearch")
+                                                           Dim before As GridControl = Find(Of GridControl)(ucTemp, "gcHolBefore")
+                                                           Assert.Equal(New String() {"P8MP01", "P8MP02"}, Column(before, "qMasterID").ToArray())
+                                                           ' Value change of +100 units on the first parcel.
+                                                           CType(before.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Select", True)
+                                                           Find(Of BaseEdit)(ucTemp, "txtUnit").EditValue = "100"
+                                                           Dim after As GridControl = Find(Of GridControl)(ucTemp, "gcHolAfter")
+                                                           Assert.Equal(New String() {"P8MP01"}, Column(after, "qMasterID").ToArray())
+                                                           Assert.Equal(1100D, CDec(Column(after, "UnitFaceValue")(0)))
+                                                           ' Saving needs a counterparty.
+                                                           Answers.Enqueue(DialogResult.Yes)
+                                                           Press(ucTemp, "btnSave")
+                                                           Assert.DoesNotContain(MainMdl.MYLanguage.Str_RecordsSaved, Messages)
+                                                           Find(Of BaseEdit)(ucTemp, "cmbCPCode").EditValue = "CP01"
+                                                           Press(ucTemp, "btnSave")
+                                                           Assert.Contains(MainMdl.MYLanguage.Str_RecordsSaved, Messages)
+                                                       End Sub)
+    End Sub
+
+    ' ---- Agency: process sequence ----
+
+    <Fact>
+    Public Sub ProcessSequenceStaysLockedUntilCtrlSThenSavesTheEditedSequence()
+        SignIn()
+        Dim frmTemp As New FormRAGProcessSequenceSDF
+        Dialog(frmTemp, Sub()
+                            Find(Of ComboBoxEdit)(frmTemp, "cmbProcessTypeID").EditValue = "EOM"
+                            Dim selected As GridControl = Find(Of GridControl)(frmTemp, "gcScriptListSelected")
+                            Dim scripts As GridControl = Find(Of GridControl)(frmTemp, "gcScriptList")
+                            Assert.Equal(New String() {"P8EOM1", "P8EOM2"}, Column(selected, "qScriptID").ToArray())
+                            Assert.Equal(New String() {"P8EOM3"}, Column(scripts, "qScriptID").ToArray())
+                            ' Adding is locked until Ctrl+S is pressed on the process type.
+                            Press(frmTemp, "btnAdd")
+                            Assert.Equal(2, Column(selected, "qScriptID").Count)
+                            Dim ctrlS As New KeyEventArgs(Keys.Control Or Keys.S)
+                            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of ComboBoxEdit)(frmTemp, "cmbProcessTypeID"), New Object() {ctrlS})
+                            Press(frmTemp, "btnAdd")
+                            Assert.Equal(New String() {"P8EOM1", "P8EOM2", "P8EOM3"}, Column(selected, "qScriptID").ToArray())
+                            Assert.Empty(CType(scripts.DataSource, DataTable).DefaultView.Cast(Of DataRowView)())
+                            ' Removing the first script renumbers the others from 1.
+                            CType(selected.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+                            Press(frmTemp, "btnRemove")
+                            Assert.Equal(New String() {"P8EOM2", "P8EOM3"}, Column(selected, "qScriptID").ToArray())
+                            Assert.Equal(New String() {"1", "2"}, Column(selected, "Sequence").ToArray())
+                            Press(frmTemp, "btnSave")
+                            Assert.Contains("Record Saved", Messages)
+                        End Sub)
+        Dim sequence As Dictionary(Of String, String) = StoreRows("_AgencyProcessSequenceSdf").Where(Function(r) Convert.ToString(r("RootScript")) = "EOM").ToDictionary(Function(r) CStr(r("qScriptID")), Function(r) Convert.ToString(r("Sequence")))
+        Assert.Equal("0", sequence("P8EOM1"))
+        Assert.Equal("1", sequence("P8EOM2"))
+        Assert.Equal("2", sequence("P8EOM3"))
+    End Sub
+
+    ' ---- Portfolio: integrations ----
+
+    <Fact>
+    Public Sub BlackRockAladdinExportsThePositionsHeldOnTheDateAndShowsTheLastRun()
+        SignIn()
+        Dim frmTemp As New FormBlackRockAladdin
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ObreRo-AppServer", "Aladdin", "POS_20260331.csv")
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Dialog(frmTemp, Sub()
+                            Find(Of DateEdit)(frmTemp, "DtBizDate").DateTime = New Date(2026, 3, 31)
+                            Press(frmTemp, "BtnOutDailyPosition")
+                            Assert.Contains("IMS-Aladdin Position File Exported.", Messages)
+                            Dim lastRun As Control = Find(Of Control)(frmTemp, "LblAladdinLastRunTime")
+                            Assert.Contains(file, lastRun.Text)
+                            Assert.Equal(System.Drawing.Color.Green, lastRun.ForeColor)
+                        End Sub)
+        Dim lines As String() = IO.File.ReadAllLines(file)
+        Assert.Equal("FundCode,StockCode,Units", lines(0))
+        ' Held on 31 March 2026: the forward traded in January and maturing in 2027.
+        Assert.Contains("FUND01,FWD*USD*MYR*CUST01,-50000", lines)
+    End Sub
+
+    ' ---- Agency: agent payment ----
+
+    <Fact>
+    Public Sub AgentPaymentListsTheOutstandingPaymentsOfTheAgentAndBusinessTypeChosen()
+        SignIn()
+        Dim ucTemp As New UcRAGAgentPayment
+        Tab(ucTemp, "Agent Payment", Sub()
+                                          Dim grid As GridControl = Find(Of GridControl)(ucTemp, "gcAgentCommSum")
+                                          Assert.Equal(New String() {"AGT01", "AGT01", "AGT02"}, Column(grid, "qAgentCode").ToArray())
+                                          ' Only the payment marked to pay before comes ticked.
+                                          Assert.Equal(New String() {"True", "False", "False"}, Column(grid, "Select").ToArray())
+                                          Find(Of RadioGroup)(ucTemp, "rdgBusinessType").SelectedIndex = 2
+                                          Assert.Equal(New String() {"AGT02"}, Column(CType(Find(Of GridControl)(ucTemp, "gcAgentCommSum"), GridControl), "qAgentCode").ToArray())
+                                          Find(Of RadioGroup)(ucTemp, "rdgBusinessType").SelectedIndex = 0
+                                          Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "CmbAgentCode").SetMyValue("AGT01")
+                                          Assert.Equal(New String() {"Upfront Commission", "Trailer Fee"}, Column(grid, "CommType").ToArray())
+                                      End Sub)
+    End Sub
+
     ' ---- helpers ----
 
     Private Shared m_Failure As Exception

@@ -430,6 +430,164 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal("AGT02", FendarenServices.SDFTranService.GetFundListByPrincipalNType("P0901", "JOINT")(0).AgentCode)
     End Sub
 
+    <Fact>
+    Public Sub UtfBookingProcessListsTheOrdersOfTheValueDateAndBooksThePendingOrdersOfTheModeOnlyAfterEndOfDay()
+        SignIn()
+        Dim UCBook As New ObreRo.UcUTFBookingProcess
+        Dim listedBefore As String = Nothing
+        Dim refused As String() = Nothing
+        Dim warnings As String() = Nothing
+        Dim processed As String = Nothing
+        Dim pending As String = Nothing
+        OpenTab(UCBook, "UTF Booking Process Screen",
+                Sub()
+                    Find(Of ComboBoxEdit)(UCBook, "CmbTranMode").Text = "Order"
+                    Find(Of DateEdit)(UCBook, "dtpValueDate").EditValue = New Date(2031, 6, 10)
+                    listedBefore = Find(Of LabelControl)(UCBook, "LblProceesed").Text & " " & Find(Of LabelControl)(UCBook, "LblUnprocessed").Text
+                    ' While the end of day integration runs, nothing is booked.
+                    Press(UCBook, "BtnProcess")
+                    refused = Messages.ToArray()
+                    WithEndOfDayCompleted(Sub()
+                                              Answers.Enqueue(DialogResult.Yes)
+                                              Press(UCBook, "BtnProcess")
+                                          End Sub)
+                    warnings = Find(Of ListBoxControl)(UCBook, "ListWarning").Items.Cast(Of Object).Select(Function(i) CStr(i)).ToArray()
+                    processed = Find(Of LabelControl)(UCBook, "LblProceesed").Text
+                    pending = Find(Of LabelControl)(UCBook, "LblUnprocessed").Text
+                End Sub)
+        Assert.Equal("1 processed record(s) 2 record(s) pending process.", listedBefore)
+        Assert.Equal({"End of day integration for OnePortfolio and UWealth is in process, cannot proceed at this time."}, refused)
+        Assert.Equal("Process Done.", Messages.Last())
+        Assert.EndsWith(" 1 UTF order(s) booked.", warnings.Last())
+        ' The redemption is booked; the switch-in is no order of the mode "Order" and stays pending.
+        Assert.Equal("2 processed record(s)", processed)
+        Assert.Equal("1 record(s) pending process.", pending)
+        Assert.Equal("T", CStr(AppServer.Store.Table("FoUTFPositionTrn").Select("qUTFTrnID = 'UTFBK9102'")(0)("Uploaded")))
+        Assert.Equal("A", CStr(AppServer.Store.Table("FoUTFPositionTrn").Select("qUTFTrnID = 'UTFBK9103'")(0)("Uploaded")))
+    End Sub
+
+    <Fact>
+    Public Sub UtfOrderUnGroupReleasesTheTickedSwitchPairFromItsOrdersAndRefusesOrdersNotGrouped()
+        SignIn()
+        Dim UCUnGroupOrder As New ObreRo.UcUTFUnGroupOrder
+        Dim listed As DataTable = Nothing
+        Dim ticked As String = Nothing
+        Dim noneMessages As String() = Nothing
+        Dim relisted As DataTable = Nothing
+        OpenTab(UCUnGroupOrder, "UTF Order - UnGroup",
+                Sub()
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UCUnGroupOrder, "cmbCPCode").SetMyValue("FH91")
+                    Find(Of DateEdit)(UCUnGroupOrder, "dtpTradeDate").EditValue = New Date(2031, 6, 11)
+                    Press(UCUnGroupOrder, "btnSearch")
+                    Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(UCUnGroupOrder, "Grid_Data")
+                    listed = CType(grid.DataSource, DataTable)
+                    WithEndOfDayCompleted(Sub()
+                                              Press(UCUnGroupOrder, "BtnUnGroup")
+                                              noneMessages = Messages.ToArray()
+                                              ' An order not grouped can't be ticked; ticking one side of a switch ticks the other.
+                                              TickOrders(grid, "UTFUG9103", "UTFUG9101")
+                                              ticked = Find(Of LabelControl)(UCUnGroupOrder, "lblRemarks").Text
+                                              Press(UCUnGroupOrder, "BtnUnGroup")
+                                          End Sub)
+                    relisted = CType(grid.DataSource, DataTable)
+                End Sub)
+        Assert.Equal({"UTFUG9101", "UTFUG9102", "UTFUG9103"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qUTFTrnID"))).OrderBy(Function(id) id).ToArray())
+        Assert.Equal({"No UTF order selected."}, noneMessages)
+        Assert.Equal("2 Record(s) Selected", ticked)
+        Assert.Equal("2 UTF order(s) ungrouped.", Messages.Last())
+        ' Listed again: the pair has left its orders, the other order is as it was.
+        Assert.Equal("", CStr(relisted.Select("qUTFTrnID = 'UTFUG9101'")(0)("qUTFOrderID")))
+        Assert.Equal("", CStr(relisted.Select("qUTFTrnID = 'UTFUG9102'")(0)("qUTFOrderID")))
+        Assert.Equal("UTFORDUG93", CStr(relisted.Select("qUTFTrnID = 'UTFUG9103'")(0)("qUTFOrderID")))
+    End Sub
+
+    <Fact>
+    Public Sub UtfOrderGroupingGroupsTheTickedPendingOrdersIntoOneOrderAndListsTheRestStillPending()
+        SignIn()
+        Dim UCHis As New ObreRo.UcUTFGroupOrder
+        Dim pendingBefore As String() = Nothing
+        Dim ticked As String = Nothing
+        Dim pendingAfter As String() = Nothing
+        OpenTab(UCHis, "UTF Order - Grouping",
+                Sub()
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UCHis, "cmbCPCode").SetMyValue("FH92")
+                    Find(Of DateEdit)(UCHis, "dtpTradeDate").EditValue = New Date(2031, 6, 12)
+                    Find(Of DateEdit)(UCHis, "dtpValueDate").EditValue = New Date(2031, 6, 13)
+                    Press(UCHis, "btnSearch")
+                    Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(UCHis, "Grid_Data")
+                    pendingBefore = PendingIDs(grid)
+                    TickOrders(grid, "UTFGR9201", "UTFGR9202", "UTFGR9203")
+                    ticked = Find(Of LabelControl)(UCHis, "lblRemarks").Text
+                    WithEndOfDayCompleted(Sub() Press(UCHis, "BtnSave"))
+                    pendingAfter = PendingIDs(grid)
+                End Sub)
+        Assert.Equal({"UTFGR9201", "UTFGR9202", "UTFGR9203"}, pendingBefore)
+        ' The order that may not be grouped (grouping flag 0) is not ticked.
+        Assert.Equal("2 Record(s) Selected", ticked)
+        Assert.Equal("2 UTF order(s) grouped into 1 order(s).", Messages.Last())
+        Assert.Equal({"UTFGR9203"}, pendingAfter)
+        Dim stored = AppServer.Store.Table("FoUTFPositionTrn")
+        Dim orderID As String = CStr(stored.Select("qUTFTrnID = 'UTFGR9201'")(0)("qUTFOrderID"))
+        Assert.NotEqual("", orderID)
+        Assert.Equal(orderID, CStr(stored.Select("qUTFTrnID = 'UTFGR9202'")(0)("qUTFOrderID")))
+    End Sub
+
+    <Fact>
+    Public Sub UtfCorporateEventOpensWithoutErrorsAndLoadsTheDeclaredEventChosen()
+        SignIn()
+        Dim ucUTFCorpEvt As New ObreRo.UcUTFCorporateEvt
+        Dim openMessages As String() = Nothing
+        Dim stock As Object = Nothing
+        Dim remarks As String = Nothing
+        Dim tranDesc As String = Nothing
+        Dim saveEnabled As Boolean = False
+        OpenTab(ucUTFCorpEvt, "UTF Corporate Event",
+                Sub()
+                    openMessages = Messages.ToArray()
+                    Dim declareID = Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFCorpEvt, "CmbEvtDeclareID")
+                    declareID.SetMyValue("UTFDEC91")
+                    GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(declareID, {EventArgs.Empty})
+                    stock = Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFCorpEvt, "CmbStock").EditValue
+                    remarks = Find(Of MemoEdit)(ucUTFCorpEvt, "MemoEditRemarks").Text
+                    tranDesc = Find(Of TextEdit)(ucUTFCorpEvt, "txtTranDesc").Text
+                    saveEnabled = Find(Of Button)(ucUTFCorpEvt, "BtnCorpSave").Enabled
+                End Sub)
+        Assert.Empty(openMessages)
+        Assert.Empty(Messages)
+        Assert.Equal("UTF001", CStr(stock))
+        Assert.Equal("Bonus 1 for 10", remarks)
+        Assert.Equal("UTF Bonus Issue", tranDesc)
+        ' An event not yet uploaded may still be changed.
+        Assert.True(saveEnabled)
+    End Sub
+
+    ''' <summary>Runs the step with the end of day integration marked completed (the company setting the
+    ''' UTF order screens check), then marks it as before.</summary>
+    Private Shared Sub WithEndOfDayCompleted(ByVal stepToRun As Action)
+        Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'EODCompleted_OP_UW'")(0)
+        Dim before As Object = setting("S_Value")
+        setting("S_Value") = "True"
+        Try
+            stepToRun()
+        Finally
+            setting("S_Value") = before
+        End Try
+    End Sub
+
+    ''' <summary>Ticks the orders' rows in the grid, one after the other, as the user would.</summary>
+    Private Shared Sub TickOrders(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal ParamArray trnIDs() As String)
+        Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+        Dim rows As DataTable = CType(grid.DataSource, DataTable)
+        For Each id As String In trnIDs
+            view.SelectRow(view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qUTFTrnID = '" & id & "'")(0))))
+        Next
+    End Sub
+
+    ''' <summary>The order IDs the grid shows (its filter applied), in order.</summary>
+    Private Shared Function PendingIDs(ByVal grid As DevExpress.XtraGrid.GridControl) As String()
+        Return CType(grid.DataSource, DataTable).DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("qUTFTrnID"))).OrderBy(Function(id) id).ToArray()
+    End Function
+
     ''' <summary>Double-clicks the grid's rows as the user would.</summary>
     Private Shared Sub DoubleClickGrid(ByVal grid As DevExpress.XtraGrid.GridControl)
         Dim rows As Control = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)

@@ -6,7 +6,7 @@ Namespace RS_RadarLoan
     <ServiceContract()>
     Partial Public Interface IRadarLoanService
         <OperationContract()>
-        Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As Object
+        Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As DataTable
         <OperationContract()>
         Function GetBorrowerCode(ByVal BorrowerCode As String) As DSProLonBo.BoLonBorrowerSdfDataTable
         <OperationContract()>

@@ -12,7 +12,7 @@ Namespace RS_RadarLoan
             MyBase.New(binding, remoteAddress)
         End Sub
 
-        Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As Object Implements IRadarLoanService.GenAgingAnalysis
+        Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As DataTable Implements IRadarLoanService.GenAgingAnalysis
             Return Channel.GenAgingAnalysis(ValueDate, Tenor, LoanAccCode)
         End Function
 

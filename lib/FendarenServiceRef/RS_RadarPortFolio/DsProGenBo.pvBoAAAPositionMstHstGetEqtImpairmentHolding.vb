@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of pvBoAAAPositionMstHstGetEqtImpairmentHoldingRow)
 
             Public Sub New()
-                MyBase.New("pvBoAAAPositionMstHstGetEqtImpairmentHolding", "CostFC", GetType(String), "CostSC", GetType(String), "ExchgRate", GetType(Decimal), "MarketValueFC", GetType(String), "MarketValueSC", GetType(String), "PriceCurr", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "UnitFaceValue", GetType(Decimal), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("pvBoAAAPositionMstHstGetEqtImpairmentHolding", "CostFC", GetType(String), "CostSC", GetType(String), "ExchgRate", GetType(Decimal), "HistoryDate", GetType(Date), "MarketValueFC", GetType(String), "MarketValueSC", GetType(String), "PriceCurr", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "UnitFaceValue", GetType(Decimal), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function NewpvBoAAAPositionMstHstGetEqtImpairmentHoldingRow() As pvBoAAAPositionMstHstGetEqtImpairmentHoldingRow

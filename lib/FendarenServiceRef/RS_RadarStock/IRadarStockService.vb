@@ -100,7 +100,7 @@ Namespace RS_RadarStock
         <OperationContract()>
         Function GetFoEqtOrderDataByReAllocation_CD(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable
         <OperationContract()>
-        Function GetFoEqtOrderDataByStock_Broker_TranType(ByVal Stock As String, ByVal Broker As String, ByVal SS As Integer) As DsProEqtFo.FoEqtPositionTrnDataTable
+        Function GetFoEqtOrderDataByStock_Broker_TranType(ByVal Stock As String, ByVal Broker As String, ByVal SS As String) As DsProEqtFo.FoEqtPositionTrnDataTable
         <OperationContract()>
         Function GetFoEqtOrderDataByStockCode_Allo_CD(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable
         <OperationContract()>

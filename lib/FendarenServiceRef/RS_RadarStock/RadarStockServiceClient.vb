@@ -200,7 +200,7 @@ Namespace RS_RadarStock
             Return Channel.GetFoEqtOrderDataByReAllocation_CD(StockCode)
         End Function
 
-        Public Function GetFoEqtOrderDataByStock_Broker_TranType(ByVal Stock As String, ByVal Broker As String, ByVal SS As Integer) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByStock_Broker_TranType
+        Public Function GetFoEqtOrderDataByStock_Broker_TranType(ByVal Stock As String, ByVal Broker As String, ByVal SS As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderDataByStock_Broker_TranType
             Return Channel.GetFoEqtOrderDataByStock_Broker_TranType(Stock, Broker, SS)
         End Function
 

@@ -6,7 +6,7 @@ Namespace RS_SDFEquity
             Inherits FendarenDataTable(Of aaEqtSecurityPdfRow)
 
             Public Sub New()
-                MyBase.New("aaEqtSecurityPdf", "Board", GetType(String), "EqtCustAddDesc", GetType(String), "Exchange", GetType(String), "ExerciseDate", GetType(DateTime), "ExercisePrice", GetType(Decimal), "ForeignStock", GetType(Int32), "LotRoundingOverwrite", GetType(Decimal), "MaturityDate", GetType(DateTime), "OtherCode1", GetType(String), "OtherCode2", GetType(String), "PaidUpCapital", GetType(String), "ParVal", GetType(String), "qStockType", GetType(String), "TranCall", GetType(String), "UnitTrust", GetType(String))
+                MyBase.New("aaEqtSecurityPdf", "qEqtLink", GetType(String), "PaidUpCapital", GetType(Decimal), "UnitTrust", GetType(String), "qStockType", GetType(String), "Board", GetType(String), "TranCall", GetType(Int32), "Exchange", GetType(String), "OtherCode1", GetType(String), "OtherCode2", GetType(String), "ForeignStock", GetType(Int32), "ExercisePrice", GetType(Decimal), "LotRoundingOverwrite", GetType(Decimal), "ExerciseDate", GetType(DateTime), "ParVal", GetType(Double), "MaturityDate", GetType(DateTime), "EqtCustAddDesc", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function NewaaEqtSecurityPdfRow() As aaEqtSecurityPdfRow
@@ -111,38 +111,29 @@ Namespace RS_SDFEquity
                 End Set
             End Property
 
-            Public Property PaidUpCapital As String
+            Public Property PaidUpCapital As Decimal
                 Get
-                    Return GetValue(Of String)("PaidUpCapital")
+                    Return GetValue(Of Decimal)("PaidUpCapital")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("PaidUpCapital") = value
                 End Set
             End Property
 
-            Public Property ParVal As String
+            Public Property ParVal As Double
                 Get
-                    Return GetValue(Of String)("ParVal")
+                    Return GetValue(Of Double)("ParVal")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Double)
                     Me("ParVal") = value
                 End Set
             End Property
 
-            Public Property qStockType As String
+            Public Property TranCall As Integer
                 Get
-                    Return GetValue(Of String)("qStockType")
+                    Return GetValue(Of Integer)("TranCall")
                 End Get
-                Set(ByVal value As String)
-                    Me("qStockType") = value
-                End Set
-            End Property
-
-            Public Property TranCall As String
-                Get
-                    Return GetValue(Of String)("TranCall")
-                End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Integer)
                     Me("TranCall") = value
                 End Set
             End Property
@@ -153,6 +144,24 @@ Namespace RS_SDFEquity
                 End Get
                 Set(ByVal value As String)
                     Me("UnitTrust") = value
+                End Set
+            End Property
+
+            Public Property qEqtLink As String
+                Get
+                    Return GetValue(Of String)("qEqtLink")
+                End Get
+                Set(ByVal value As String)
+                    Me("qEqtLink") = value
+                End Set
+            End Property
+
+            Public Property qStockType As String
+                Get
+                    Return GetValue(Of String)("qStockType")
+                End Get
+                Set(ByVal value As String)
+                    Me("qStockType") = value
                 End Set
             End Property
         End Class

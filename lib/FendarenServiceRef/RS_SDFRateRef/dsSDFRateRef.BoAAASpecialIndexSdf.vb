@@ -6,7 +6,7 @@ Namespace RS_SDFRateRef
             Inherits FendarenDataTable(Of BoAAASpecialIndexSdfRow)
 
             Public Sub New()
-                MyBase.New("BoAAASpecialIndexSdf", "qIndexBenchmark", GetType(String), "qIndexType", GetType(String), "BenchmarkPlus", GetType(String), "FinancialYearEnd", GetType(String), "InceptionDate", GetType(DateTime), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "RateA", GetType(String), "RateB", GetType(String), "RateC", GetType(String), "RoundDec", GetType(String), "SelectIndex", GetType(String), "SubIndexA", GetType(String), "SubIndexB", GetType(String), "SubIndexC", GetType(String))
+                MyBase.New("BoAAASpecialIndexSdf", "qIndexBenchmark", GetType(String), "qIndexType", GetType(String), "BenchmarkPlus", GetType(String), "FinancialYearEnd", GetType(String), "InceptionDate", GetType(DateTime), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "RateA", GetType(String), "RateB", GetType(String), "RateC", GetType(String), "RoundDec", GetType(String), "SubIndexA", GetType(String), "SubIndexB", GetType(String), "SubIndexC", GetType(String))
             End Sub
 
             Public Function NewBoAAASpecialIndexSdfRow() As BoAAASpecialIndexSdfRow

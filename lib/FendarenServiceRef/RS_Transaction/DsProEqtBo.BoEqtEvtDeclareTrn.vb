@@ -6,7 +6,7 @@ Namespace RS_Transaction
             Inherits FendarenDataTable(Of BoEqtEvtDeclareTrnRow)
 
             Public Sub New()
-                MyBase.New("BoEqtEvtDeclareTrn", "CloseCycle", GetType(Int32), "CustodianCode", GetType(String), "CustodianFeeCC", GetType(Int32), "DeclareDate", GetType(DateTime), "DivRate", GetType(Double), "ErrDesc", GetType(String), "ExecuteDate", GetType(DateTime), "ExercisePrice", GetType(Double), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "NewBonusUnit", GetType(Double), "NewTotalUnit", GetType(Double), "OldUnit1", GetType(Double), "OldUnit2", GetType(Double), "OthDivFeeRate", GetType(Double), "qEvtDeclareID", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "qTranMethod", GetType(Int32), "qTrnCode", GetType(String), "Ratio", GetType(Decimal), "RatioType", GetType(Int32), "ReinvestmentPrice", GetType(Double), "Remarks", GetType(String), "RightsCode", GetType(String), "RightsDesc", GetType(Int32), "RightsName", GetType(String), "RoundDecPoint", GetType(Int32), "RoundOption", GetType(Int32), "SettleCurr", GetType(String), "SettleDate", GetType(DateTime), "TaxRate", GetType(Double), "TBasis", GetType(Int32), "TEDivRate", GetType(Double), "Uploaded", GetType(String))
+                MyBase.New("BoEqtEvtDeclareTrn", "CloseCycle", GetType(Int32), "CustodianCode", GetType(String), "CustodianFeeCC", GetType(Int32), "DeclareDate", GetType(DateTime), "DivRate", GetType(Double), "ErrDesc", GetType(String), "ExecuteDate", GetType(DateTime), "ExercisePrice", GetType(Double), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "NewBonusUnit", GetType(Double), "NewTotalUnit", GetType(Double), "OldUnit1", GetType(Double), "OldUnit2", GetType(Double), "OthDivFeeRate", GetType(Double), "qEvtDeclareID", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "qTranMethod", GetType(Int32), "qTrnCode", GetType(String), "Ratio", GetType(Decimal), "RatioType", GetType(Int32), "ReinvestmentPrice", GetType(Double), "Remarks", GetType(String), "RightsCode", GetType(String), "RightsDesc", GetType(String), "RightsName", GetType(String), "RoundDecPoint", GetType(Int32), "RoundOption", GetType(Int32), "SettleCurr", GetType(String), "SettleDate", GetType(DateTime), "TaxRate", GetType(Double), "TBasis", GetType(Int32), "TEDivRate", GetType(Double), "Uploaded", GetType(String))
             End Sub
 
             Public Function NewBoEqtEvtDeclareTrnRow() As BoEqtEvtDeclareTrnRow
@@ -255,11 +255,11 @@ Namespace RS_Transaction
                 End Set
             End Property
 
-            Public Property RightsDesc As Integer
+            Public Property RightsDesc As String
                 Get
-                    Return GetValue(Of Integer)("RightsDesc")
+                    Return GetValue(Of String)("RightsDesc")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As String)
                     Me("RightsDesc") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_Transaction
             Inherits FendarenDataTable(Of BoAAAPositionMstHstRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionMstHst", "CPName", GetType(String), "MaturityDate", GetType(DateTime), "ParcelID", GetType(String), "PurchaseDate", GetType(DateTime), "RecallQty", GetType(Decimal), "SettleDate", GetType(DateTime), "UnitFaceValue", GetType(Decimal), "qFundCode", GetType(String))
+                MyBase.New("BoAAAPositionMstHst", "MaturityDate", GetType(DateTime), "ParcelID", GetType(String), "PurchaseDate", GetType(DateTime), "UnitFaceValue", GetType(Decimal), "qFundCode", GetType(String), "qMasterID", GetType(String))
             End Sub
 
             Public Function NewBoAAAPositionMstHstRow() As BoAAAPositionMstHstRow

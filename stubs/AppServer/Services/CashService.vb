@@ -45,7 +45,7 @@ Namespace Services
         End Function
 
         Public Function DownloadMaturityProposeDeal(ByVal g_CurrentCompanyID As String, ByVal ValueDate As Date, ByVal StringValue As String) As DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable Implements ICashService.DownloadMaturityProposeDeal
-            Return Filtered(New DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable, "qCompanyID", g_CurrentCompanyID, "ValueDate", ValueDate)
+            Return Filtered(New DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable, "qCompanyID", g_CurrentCompanyID, "MaturityDate", ValueDate)
         End Function
 
         Public Function DownloadOmnibusMaturity(ByVal g_CurrentCompanyID As String, ByVal BizDate As Date) As DsProCshBo.pBoCshDownloadOmnibusMaturityDataTable Implements ICashService.DownloadOmnibusMaturity
@@ -57,6 +57,10 @@ Namespace Services
         End Function
 
         Public Function EditPlacement(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean Implements ICashService.EditPlacement
+            ' each row sent replaces the placement of its transaction id
+            For Each row As DsProCshFo.FoCshPositionTrnRow In PlacementDT.Rows
+                Delete("FoCshPositionTrn", "qCshTrnID", row.qCshTrnID)
+            Next
             Save(PlacementDT)
             Return True
         End Function
@@ -108,8 +112,13 @@ Namespace Services
             Return Filtered(New DsProGenBo.v_BoAAAPositionMstHstDataTable, "qFundGrpCode", FundGrpCode)
         End Function
 
+        ''' <summary>The placements whose stock code matches the pattern (R% repos, F% deposits), not yet matured on the business date.</summary>
         Public Function GetCashHoldingByStockCode(ByVal StockCodePrefix As String) As dsProGenBo.v_BoAAAPositionMstHstDataTable Implements ICashService.GetCashHoldingByStockCode
-            Return Filtered(New dsProGenBo.v_BoAAAPositionMstHstDataTable)
+            Dim result As dsProGenBo.v_BoAAAPositionMstHstDataTable = Filtered(New dsProGenBo.v_BoAAAPositionMstHstDataTable, "qStockCode", StockCodePrefix)
+            For Each matured As DataRow In result.Select().Where(Function(r) Not r.IsNull("MaturityDate") AndAlso CDate(r("MaturityDate")).Date <= Calendar.BizDate(0, 0)).ToArray()
+                result.Rows.Remove(matured)
+            Next
+            Return result
         End Function
 
         Public Function GetCshHoldingForNorrotor(ByVal qFundCode As String, ByVal qCPCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal MaturityPrinciple As String, ByVal InterestRate As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements ICashService.GetCshHoldingForNorrotor

@@ -7,15 +7,31 @@ Namespace Services
         Implements ICommonService
 
         Public Function GetAuditLogLastAladdinExportPOS(ByVal DtBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable Implements ICommonService.GetAuditLogLastAladdinExportPOS
-            Return Rows(New dsSDFGeneral.aaAAAAuditLogDataTable)
+            ' The latest entry GenerateAladdinDailyPositionFile wrote.
+            Return RowsSorted(New dsSDFGeneral.aaAAAAuditLogDataTable, "ActionDate DESC", "Module", "ALADDIN")
         End Function
 
+        ''' <summary>Writes the positions held on the date (fund, stock, units; traded by then and not matured before it)
+        ''' to POS_yyyyMMdd.csv in the server's Aladdin folder under the temp folder, and logs the export.</summary>
         Public Function GenerateAladdinDailyPositionFile(ByVal DtBizDate As Date, ByVal p2 As String) As Boolean Implements ICommonService.GenerateAladdinDailyPositionFile
-            Return False
+            Dim held As DataTable = Rows(Store.Table("BoAAAPositionMstHst").Clone())
+            Dim lines As New List(Of String) From {"FundCode,StockCode,Units"}
+            For Each row As DataRow In held.Rows
+                If IsDBNull(row("TradeDate")) OrElse CDate(row("TradeDate")).Date > DtBizDate.Date Then Continue For
+                If Not IsDBNull(row("MaturityDate")) AndAlso CDate(row("MaturityDate")).Date < DtBizDate.Date Then Continue For
+                lines.Add(String.Join(",", row("qFundCode"), row("qStockCode"), row("UnitFaceValue")))
+            Next
+            Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "ObreRo-AppServer", "Aladdin")
+            IO.Directory.CreateDirectory(folder)
+            Dim file As String = IO.Path.Combine(folder, "POS_" & DtBizDate.ToString("yyyyMMdd") & ".csv")
+            IO.File.WriteAllLines(file, lines)
+            Store.Insert("aaAAAAuditLog", "ActionType", "EXPORT", "TableName", "POS", "StatementValues", file, "Module", "ALADDIN", "ActionDate", Date.Now)
+            Return True
         End Function
 
         Public Function GetAuditLogLastBloombergImport(ByVal CSH As String, ByVal DtBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable Implements ICommonService.GetAuditLogLastBloombergImport
-            Return Rows(New dsSDFGeneral.aaAAAAuditLogDataTable)
+            ' The latest entry logged for the Bloomberg import of that kind (CSH, BND, EQT ...).
+            Return RowsSorted(New dsSDFGeneral.aaAAAAuditLogDataTable, "ActionDate DESC", "Module", "BLOOMBERG", "TableName", CSH)
         End Function
 
         Public Sub ImportTranXML(ByVal CSH As String, ByVal DtBizDate As Date, ByVal errorMessage As String) Implements ICommonService.ImportTranXML
@@ -42,7 +58,11 @@ Namespace Services
         End Function
 
         Public Function RunQuery(Optional ByVal strSQL As String = "") As DataSet Implements ICommonService.RunQuery
-            Return New DataSet("RunQuery")
+            ' A plain SELECT of one stored table gives one table of the selected columns.
+            Dim query As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+(.+?)\s+from\s+(\w+)(?:\s+where\s+(.+?))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
+            Dim result As New DataSet("RunQuery")
+            If query.Success Then result.Tables.Add(Store.LookUp(New DataTable(query.Groups(2).Value), query.Groups(1).Value.Replace(","c, "|"c), query.Groups(2).Value, "", query.Groups(3).Value, "", ""))
+            Return result
         End Function
 
         Public Sub GenerateCyberbosDebitCreditNote(ByVal variable_bizDate As Date) Implements ICommonService.GenerateCyberbosDebitCreditNote

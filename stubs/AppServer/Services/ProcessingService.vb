@@ -187,6 +187,10 @@ Namespace Services
         End Sub
 
         Public Sub LoanEVT(ByVal EventID As String, ByVal MasterID As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal TradeDate2 As Date, ByVal LoanAccCode As String, ByVal FundCode As String, ByVal SCNetProceed As Decimal, ByVal TrnCode As String, ByVal PrincipalAmt As Decimal, ByVal IntRate As Double, ByVal InterestAmt As Decimal, ByVal PenaltyRate As Double, ByVal PenaltyAmt As Decimal, ByVal Expenses As Decimal, ByVal ExRate As Double, ByVal LPD As String, ByVal LDExpiryDate As Date, ByVal p19 As String, ByVal Remarks As String, ByVal ParcelID As String, ByVal p22 As Boolean) Implements IProcessingService.LoanEVT
+            ' A loan event is a position transaction of the loan account (ContractNote): a new one gets an
+            ' id of its own, one loaded again (EventID) is replaced; premium and expenses are stored negated.
+            Upsert("BoAAAPositionTrn", 1, "qEventTrxID", If(String.IsNullOrEmpty(EventID), NextNo("LON"), EventID), "qMasterID", MasterID, "qTrnCode", TrnCode, "ContractNote", LoanAccCode, "qFundCode", FundCode, "TradeDate", TradeDate, "AccDate", AccDate, "PayDate", SettleDate,
+                   "UnitFaceValue", PrincipalAmt, "TranPrice", IntRate, "TranIncome", InterestAmt, "TranYTM", PenaltyRate, "TranPreAcq", -PenaltyAmt, "TranExpenses", -Expenses, "SCNetProceed", SCNetProceed, "ExchgRateSF", ExRate, "LCD", LPD, "NCD", LDExpiryDate, "qParcelID", ParcelID, "Remarks", Remarks)
         End Sub
 
         Public Sub MMBatchUplift(ByVal DTCashMstHst As DataTable, ByVal UpliftDate As Date, ByVal Interest As String, ByVal Remarks As String) Implements IProcessingService.MMBatchUplift
@@ -202,6 +206,13 @@ Namespace Services
 
         Public Sub ProcessP2PTransaction(ByVal tblToProcess As DataTable, ByRef Msg As String, ByRef WarnInfo As String, ByRef SysWarnInfo As String) Implements IProcessingService.ProcessP2PTransaction
             Msg = If(tblToProcess Is Nothing, 0, tblToProcess.Rows.Count) & " P2P transaction(s) processed."
+            ' Every row sent is a transaction processed, whatever its row state (the screen sends copied rows).
+            If tblToProcess IsNot Nothing Then
+                tblToProcess.AcceptChanges()
+                For Each row As DataRow In tblToProcess.Rows
+                    row.SetAdded()
+                Next
+            End If
             SaveSent(tblToProcess)
             WarnInfo = ""
             SysWarnInfo = ""
@@ -363,6 +374,10 @@ Namespace Services
         Public Sub UpdateSettlementTrnbyTrnID(ByVal arrDataIn As String(), ByVal Backdated As Boolean, ByVal AccDate As Date, ByVal PayMode As String, ByVal PayRef As String, ByVal Remarks As String, ByRef RecActSettle As Integer, ByRef RecActNotSettle As Integer) Implements IProcessingService.UpdateSettlementTrnbyTrnID
             RecActSettle = If(arrDataIn, New String() {}).Count(Function(id) Not String.IsNullOrEmpty(id))
             RecActNotSettle = 0
+            ' Each record starts with the trade's ID; a settled trade is no longer listed as unsettled.
+            For Each record As String In If(arrDataIn, New String() {}).Where(Function(r) Not String.IsNullOrEmpty(r))
+                Delete("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", record.Split(","c)(0))
+            Next
         End Sub
 
         Public Sub UpdateSODEOD(ByVal Process As String, ByVal Cycle As Integer) Implements IProcessingService.UpdateSODEOD
@@ -370,6 +385,8 @@ Namespace Services
         End Sub
 
         Public Sub UpliftMM(ByVal CashMtyStockCode As String, ByVal Year As Double, ByVal p2 As Boolean, ByVal Swap_Form As String, ByVal FromFund As String, ByVal ToFund As String, ByVal Trandate As Date, ByVal Trandate2 As Date, ByVal Trandate3 As Date, ByVal Trandate4 As Date, ByVal Trandate5 As Date, ByVal CashMMUplift_CostCenterStockCash As String, ByVal CashMtyCCY As String, ByVal SpotRate As Double, ByVal CostFC As Double, ByVal TotalAccruedInterestAES As Double, ByVal CostSC As Double, ByVal CostFC2 As Double, ByVal CostFC3 As Double, ByVal CashMMUplift_StockCode As String, ByVal CashMMUplift_Counterparty As String, ByVal CostSC2 As Double, ByVal Remark As String, ByVal AccruedInterest As Double, ByVal ParcelID As String, ByVal KeyInDate As String, ByVal KeyInBy As String) Implements IProcessingService.UpliftMM
+            ' The placement ends early (is uplifted) on the date given, at the rate and with the interest received entered.
+            Upsert("v_BoAAAPositionMstHst", 1, "qMasterID", CashMtyStockCode, "MaturityDate", Trandate.Date, "PurchaseYTM", Year, "AccruedInterest", AccruedInterest)
         End Sub
 
         Public Sub UploadAllTypeCashBatchUpload(ByVal DTTrans As DataTable, ByVal CasePlacement As Integer, ByVal p2 As Boolean) Implements IProcessingService.UploadAllTypeCashBatchUpload
@@ -394,7 +411,14 @@ Namespace Services
         End Sub
 
         Public Sub UTFTranProcessing(ByVal Cycle As Integer, ByVal p1 As Integer, ByVal p2 As Integer, ByVal p3 As Integer, ByRef StrMessage As String, ByVal p5 As String, ByVal TrnCode As String, ByVal FundCode As String, ByVal StockCode As String, ByVal strcmbUTFProcessGrp As String, ByVal ValueDate As Date, ByVal strcmbFundCoID As String, ByVal CurRowFilter As String) Implements IProcessingService.UTFTranProcessing
-            StrMessage = RunHoldings("UTFTranProcessing", ValueDate, FundCode, StockCode)
+            ' The pending orders of the value date with the transaction codes and keys given are booked.
+            Dim booked As Integer = 0
+            For Each order As DataRow In PlainRows("FoUTFPositionTrn", "ValueDate", ValueDate, "qFundCode", FundCode, "qStockCode", StockCode).Rows
+                If Text(order("Uploaded")) = "T" OrElse Not TrnCode.Split("|"c).Contains(If(Text(order("qTrnCode")), "").Trim()) Then Continue For
+                booked += 1
+                Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", order("qUTFTrnID"), "Uploaded", "T")
+            Next
+            StrMessage = RunHoldings("UTFTranProcessing", ValueDate, FundCode, StockCode) & " " & booked & " UTF order(s) booked."
         End Sub
 
     End Class

@@ -53,7 +53,20 @@ Namespace Services
         End Function
 
         Public Function GetCashLimitEngine(ByVal BreachDT As DsProCshFo.BreachDTDataTable, ByVal EditMode As Boolean) As DataTable Implements IRadarCashService.GetCashLimitEngine
-            Return Filtered(Table("sp_GenGlobalLimit").Clone())
+            ' the cash limits held (table CashLimitEngine) of each fund and security sent
+            Dim result As New DataTable("CashLimitEngine")
+            result.Columns.Add("qFundCode", GetType(String))
+            result.Columns.Add("qStockCode", GetType(String))
+            result.Columns.Add("AvailableLimit", GetType(Decimal))
+            result.Columns.Add("LimitType", GetType(String))
+            For Each breach As DsProCshFo.BreachDTRow In BreachDT.Rows
+                For Each limit As DataRow In Table("CashLimitEngine").Select()
+                    If Same(limit("qFundCode"), breach.qFundCode) AndAlso Same(limit("qStockCode"), breach.qStockCode) Then
+                        result.Rows.Add(limit("qFundCode"), limit("qStockCode"), ToType(limit("AvailableLimit"), GetType(Decimal)), limit("LimitType"))
+                    End If
+                Next
+            Next
+            Return result
         End Function
 
         Public Function GetCashPoolFundComponent(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal SectionPF As Integer, ByVal arg6 As Integer, ByVal PCR As String, ByVal QFND As String) As DsProCshFo.sp_GenCashPoolFundComponentDataTable Implements IRadarCashService.GetCashPoolFundComponent

@@ -6,8 +6,41 @@ Namespace Services
     Partial Public Class RadarLoanService
         Implements IRadarLoanService
 
-        Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As Object Implements IRadarLoanService.GenAgingAnalysis
-            Return Nothing
+        Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As DataTable Implements IRadarLoanService.GenAgingAnalysis
+            ' Each loan account's payment due on its next payment date (the installment and the interest on
+            ' the authorised amount since the last payment date) is current until that date, and after it is
+            ' aged by the days past due in ranges of the tenor's days: 1 - T, T+1 - 2T, 2T+1 - 3T, 3T+1 - 4T, over 4T.
+            Dim days As Integer = CInt(Tenor)
+            Dim result As New DataTable("AgingAnalysis")
+            For Each name As String In {"qLoanAccCode", "qBorrowerCode", "BorrowerName", "qCurrencyCode"}
+                result.Columns.Add(name, GetType(String))
+            Next
+            result.Columns.Add("NCD", GetType(Date))
+            result.Columns.Add("DayPastDue", GetType(Integer))
+            For Each name As String In {"AuthorizedAmt", "UnitFaceValue", "OSPmtPrincipal", "OSPmtInt", "AmtNotDue", "OvrDueRange1", "OvrDueRange2", "OvrDueRange3", "OvrDueRange4", "OvrDueRange5"}
+                result.Columns.Add(name, GetType(Decimal)).DefaultValue = 0D
+            Next
+            Dim amount As Func(Of DataRow, String, Decimal) = Function(r, c) If(IsDBNull(r(c)), 0D, CDec(ToType(r(c), GetType(Decimal))))
+            For Each loan As DataRow In Filtered(Table("BoLonApplicationMstSdf").Clone(), "qLoanAccCode", LoanAccCode).Rows
+                If IsDBNull(loan("NextPymtDate")) OrElse IsDBNull(loan("LastPymtDate")) Then Continue For
+                Dim due As Date = CDate(ToType(loan("NextPymtDate"), GetType(Date))).Date
+                Dim interest As Decimal = Math.Round(amount(loan, "AuthorizedAmt") * (amount(loan, "IntRate") + amount(loan, "IntPlus")) * CDec((due - CDate(ToType(loan("LastPymtDate"), GetType(Date))).Date).TotalDays) / 365D, 2, MidpointRounding.AwayFromZero)
+                Dim pastDue As Integer = Math.Max(0, CInt((ValueDate.Date - due).TotalDays))
+                Dim row As DataRow = result.NewRow()
+                row("qLoanAccCode") = loan("qLoanAccCode")
+                row("qBorrowerCode") = loan("qBorrowerCode")
+                row("BorrowerName") = If(Find("BorrowerName", "BoLonBorrowerSdf", "qBorrowerCode", loan("qBorrowerCode")), "")
+                row("qCurrencyCode") = loan("qCurrencyCode")
+                row("AuthorizedAmt") = amount(loan, "AuthorizedAmt")
+                row("UnitFaceValue") = amount(loan, "AuthorizedAmt")
+                row("NCD") = due
+                row("DayPastDue") = pastDue
+                row("OSPmtPrincipal") = amount(loan, "PymtAmt")
+                row("OSPmtInt") = interest
+                row(If(pastDue = 0, "AmtNotDue", "OvrDueRange" & Math.Min(5, (pastDue - 1) \ days + 1))) = amount(loan, "PymtAmt") + interest
+                result.Rows.Add(row)
+            Next
+            Return result
         End Function
 
         Public Function GetBorrowerCode(ByVal BorrowerCode As String) As DSProLonBo.BoLonBorrowerSdfDataTable Implements IRadarLoanService.GetBorrowerCode
@@ -35,7 +68,20 @@ Namespace Services
         End Function
 
         Public Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal arg3 As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable Implements IRadarLoanService.GetLoanAppByLoanAccCodeNAppDate
-            Return FilteredFrom("BoLonApplicationSdf", New DSProLonBo.pvGetLoanAppDataForApprovalDataTable, "qLoanAccCode", LoanAccCode)
+            ' The applications of the statuses given ("P|R") applied for within the dates, with the amount
+            ' proposed as the loan amount and the borrower's name.
+            Dim result = FilteredFrom("BoLonApplicationSdf", New DSProLonBo.pvGetLoanAppDataForApprovalDataTable, "qLoanAccCode", LoanAccCode)
+            For Each row As DataRow In result.Rows.Cast(Of DataRow)().ToList()
+                Dim appDate As String = Find("AppDate", "BoLonApplicationSdf", "qLoanAccCode", row("qLoanAccCode"))
+                If Not arg3.Split("|"c).Contains(Convert.ToString(row("Status"))) OrElse String.IsNullOrEmpty(appDate) OrElse CDate(ToType(appDate, GetType(Date))).Date < AppStartDate.Date OrElse CDate(ToType(appDate, GetType(Date))).Date > AppEndDate.Date Then
+                    result.Rows.Remove(row)
+                    Continue For
+                End If
+                row("LoanAmount") = ToType(Find("ProposedLoanAmt", "BoLonApplicationSdf", "qLoanAccCode", row("qLoanAccCode")), result.Columns("LoanAmount").DataType)
+                row("BorrowerName") = If(Find("BorrowerName", "BoLonBorrowerSdf", "qBorrowerCode", row("qBorrowerCode")), "")
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetLoanAppDetails(ByVal LoanAccCode As String) As DSProLonBo.BoLonApplicationSdfDataTable Implements IRadarLoanService.GetLoanAppDetails
@@ -47,7 +93,7 @@ Namespace Services
         End Function
 
         Public Function GetLoanAppMstByAccCodeView(ByVal LoanAccCode As String) As DSProLonBo.pvBoLonApplicationMstSdfDataTable Implements IRadarLoanService.GetLoanAppMstByAccCodeView
-            Return FilteredFrom("BoLonApplicationMstSdf", New DSProLonBo.pvBoLonApplicationMstSdfDataTable)
+            Return FilteredFrom("BoLonApplicationMstSdf", New DSProLonBo.pvBoLonApplicationMstSdfDataTable, "qLoanAccCode", LoanAccCode)
         End Function
 
         Public Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date) As DataTable Implements IRadarLoanService.GetLoanProjSchedule

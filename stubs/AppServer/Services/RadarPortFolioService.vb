@@ -88,7 +88,7 @@ Namespace Services
         End Function
 
         Public Function GenerateSPPIPassFailReport(ByVal DtRptDate As Date) As DsProBndBo.SPPIPassFailReportDataTable Implements IRadarPortFolioService.GenerateSPPIPassFailReport
-            Return ListRows(New DsProBndBo.SPPIPassFailReportDataTable)
+            Return ListRows(New DsProBndBo.SPPIPassFailReportDataTable, "HistoryDate", DtRptDate.Date)
         End Function
 
         Public Function GetaaAAAEnquirySdfByID(ByVal Item As String) As dsSDFGeneral.aaAAAEnquirySdfDataTable Implements IRadarPortFolioService.GetaaAAAEnquirySdfByID
@@ -259,7 +259,7 @@ Namespace Services
         End Function
 
         Public Function GetMultiPurposeHolding(ByVal AccDate As Date, ByVal qFundCode As String, ByVal BndStock As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetMultiPurposeHolding
-            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(qFundCode))
+            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(qFundCode), "qStockCode", KeyOrAll(BndStock))
         End Function
 
         Public Sub GetPaymentGatewayRecord() Implements IRadarPortFolioService.GetPaymentGatewayRecord
@@ -327,7 +327,8 @@ Namespace Services
         End Function
 
         Public Function GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag(ByVal SettleDate As Date, ByVal ProductType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal BrokerCode As String) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements IRadarPortFolioService.GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag
-            Return ListRows(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(BrokerCode))
+            ' The view's own columns only: the screen adds its selection and settlement columns itself.
+            Return Filtered(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(If(FundCode = "ALLFUNDS", "", FundCode)), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(BrokerCode))
         End Function
 
         Public Function GetUOBKHSIFlag(ByVal qFundCode As String) As DsProGenFo.SELDALIX_MstClient_GetSIDataTable Implements IRadarPortFolioService.GetUOBKHSIFlag

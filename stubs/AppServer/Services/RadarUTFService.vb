@@ -112,7 +112,12 @@ Namespace Services
         End Function
 
         Public Function GetFOUTFSwitchTrnByUser() As DsProUTFFo.pFoUTFSwitchTrnDataTable Implements IRadarUTFService.GetFOUTFSwitchTrnByUser
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.pFoUTFSwitchTrnDataTable)
+            ' The switch legs: switch out and switch in transactions joined by their group ID.
+            Dim result As New DsProUTFFo.pFoUTFSwitchTrnDataTable
+            result.TableName = "FoUTFPositionTrn"
+            RowsWhere(result, Function(r) r.Table.Columns.Contains("qUTFGroupID") AndAlso Not IsDBNull(r("qUTFGroupID")) AndAlso (Convert.ToString(r("qTrnCode")) = "UO" OrElse Convert.ToString(r("qTrnCode")) = "UI"))
+            result.TableName = "pFoUTFSwitchTrn"
+            Return result
         End Function
 
         Public Function GetFOUTFTrnByBreachID(ByVal BreachID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByBreachID
@@ -221,7 +226,7 @@ Namespace Services
         End Function
 
         Public Function GetUTFEvtDeclareIDLookUp(ByVal EvtDeclareID As String) As DsProUTFFo.aaUTFCorporateEventDataTable Implements IRadarUTFService.GetUTFEvtDeclareIDLookUp
-            Return Filtered(New DsProUTFFo.aaUTFCorporateEventDataTable)
+            Return Filtered(New DsProUTFFo.aaUTFCorporateEventDataTable, "qUTFDeclareID", EvtDeclareID)
         End Function
 
         Public Function GetUTFFOListing(ByVal CPCode As String, ByVal AccType As String, ByVal TrnType As String, ByVal UploadedFlag As String) As DsProUTFFo.spUTFFoListingDataTable Implements IRadarUTFService.GetUTFFOListing
@@ -318,6 +323,13 @@ Namespace Services
         End Sub
 
         Public Sub SaveUTFSwitchTrn(ByVal DTFundSwitch As DataTable) Implements IRadarUTFService.SaveUTFSwitchTrn
+            ' The switch's out and in legs are kept as UTF position transactions, which GetFOUTFSwitchTrnByUser lists.
+            DTFundSwitch.TableName = "FoUTFPositionTrn"
+            ' Each leg is its own order: the order ID is the leg's transaction ID.
+            If Not DTFundSwitch.Columns.Contains("qUTFOrderID") Then DTFundSwitch.Columns.Add("qUTFOrderID", GetType(String))
+            For Each leg As DataRow In DTFundSwitch.Rows
+                If leg.RowState <> DataRowState.Deleted AndAlso IsDBNull(leg("qUTFOrderID")) Then leg("qUTFOrderID") = leg("qUTFTrnID")
+            Next
             Save(DTFundSwitch)
         End Sub
 
@@ -343,9 +355,20 @@ Namespace Services
             Save(UTFData)
         End Sub
 
+        ''' <summary>Groups the orders sent (one new order ID per fund, UTF and transaction code), or with
+        ''' mode "Clear" takes them out of their orders again; ErrMsg tells what was done.</summary>
         Public Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal arg1 As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UpdateFoUTFPositionTrnOrderIDByTrnID
-            Save(selectedUTFOrders)
-            ErrMsg = ""
+            Dim orderIDs As New Dictionary(Of String, String)
+            For Each order As DataRow In selectedUTFOrders.Rows
+                If arg1 = "Clear" Then
+                    Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", order("qUTFTrnID"), "qUTFOrderID", "", "GroupingFlag", 0)
+                Else
+                    Dim key As String = Text(order("qFundCode")) & "|" & Text(order("qStockCode")) & "|" & Text(order("qTrnCode"))
+                    If Not orderIDs.ContainsKey(key) Then orderIDs(key) = NextNo("UTFORD")
+                    Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", order("qUTFTrnID"), "qUTFOrderID", orderIDs(key), "GroupingFlag", 1)
+                End If
+            Next
+            ErrMsg = selectedUTFOrders.Rows.Count & If(arg1 = "Clear", " UTF order(s) ungrouped.", " UTF order(s) grouped into " & orderIDs.Count & " order(s).")
             Return True
         End Function
 

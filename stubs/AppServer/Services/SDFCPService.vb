@@ -214,7 +214,7 @@ Namespace Services
         End Function
 
         Public Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetAllProcessSequecebyRootScript
-            Return Filtered(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+            Return Filtered(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, "RootScript", ProcessTypeID)
         End Function
 
         Public Function GetChargeCodeDetails(ByVal Code As String) As DsProAgyBo._AgentChargeCodeSdfDataTable Implements ISDFCPService.GetChargeCodeDetails
@@ -309,8 +309,9 @@ Namespace Services
             Return Filtered(New DsProAgyBo._AgentMasterSpecialSdfDataTable, "qCommAssetClass", CommAssetClass, "FundCommCat", FundCommCat)
         End Function
 
+        ''' <summary>The scripts of the process type that hold no place in its sequence (Sequence empty or 0).</summary>
         Public Function GetNonSelectedScriptByRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetNonSelectedScriptByRootScript
-            Return Filtered(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+            Return RowsWhere(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, Function(row) Same(row("RootScript"), ProcessTypeID) AndAlso SequenceOf(row) = 0)
         End Function
 
         Public Function GetPaymentFileView(ByVal BatchID As String) As DsProAgyBo.sp_GetPaymentFileViewDataTable Implements ISDFCPService.GetPaymentFileView
@@ -321,16 +322,18 @@ Namespace Services
             Return Filtered(New DsProAgyBo.sp_GetPaymentViewDataTable, "qCPCode", CPCode)
         End Function
 
+        ''' <summary>The scripts of the process type's sequence, in their order.</summary>
         Public Function GetProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetProcessSequecebyRootScript
-            Return Filtered(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+            Return RowsWhere(New DsProAgyBo._AgencyProcessSequenceSdfDataTable, Function(row) Same(row("RootScript"), ProcessTypeID) AndAlso SequenceOf(row) > 0, "Sequence")
         End Function
 
         Public Function GetSelectedIssueSize(ByVal StockCode As String, ByVal StartDate As Date, ByVal EndDate As Date) As dsSDFCP.aaAAAIssueSizeSdfDataTable Implements ISDFCPService.GetSelectedIssueSize
             Return FilteredBetween(New dsSDFCP.aaAAAIssueSizeSdfDataTable, "HistoryDate", StartDate, EndDate, "qStockCode", StockCode)
         End Function
 
+        ''' <summary>The outstanding agent payments of the agent and asset class ("%%" for all) and business type ("-1" for all).</summary>
         Public Function GetTotalAgentOutstandingPayment(ByVal arg0 As Date, ByVal AgentCode As String, ByVal ComAssetClass As String, ByVal BusinessType As String) As DataTable Implements ISDFCPService.GetTotalAgentOutstandingPayment
-            Return Filtered(Table("GetTotalAgentOutstandingPayment").Clone())
+            Return Filtered(Table("GetTotalAgentOutstandingPayment").Clone(), "qAgentCode", AgentCode, "qCommAssetClass", ComAssetClass, "BusinessType", If(BusinessType = "-1", Nothing, BusinessType))
         End Function
 
         Public Function GetTrailerCommByDateAgentCommRankNCurr(ByVal EffectiveDate As Date, ByVal AgentCom As String, ByVal Rank As Integer, ByVal Currency As String) As DsProAgyBo._AgentTrailerCommSdfDataTable Implements ISDFCPService.GetTrailerCommByDateAgentCommRankNCurr
@@ -451,9 +454,23 @@ Namespace Services
             Save(DT)
         End Sub
 
+        ''' <summary>The rows sent become the process type's whole sequence: each script sent takes its Sequence,
+        ''' every other script of the process type leaves the sequence (Sequence 0).</summary>
         Public Function UpdateProcessSequenceSdf(ByVal DTS As DsProAgyBo._AgencyProcessSequenceSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements ISDFCPService.UpdateProcessSequenceSdf
-            Save(DTS)
+            Dim store As DataTable = Table("_AgencyProcessSequenceSdf")
+            SyncLock store
+                For Each row As DataRow In store.Rows
+                    If row.RowState = DataRowState.Deleted OrElse Not Same(row("RootScript"), ProcessTypeID) Then Continue For
+                    Dim sent As DataRow = DTS.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qScriptID"), row("qScriptID")))
+                    row("Sequence") = If(sent Is Nothing, 0, sent("Sequence"))
+                Next
+            End SyncLock
             Return True
+        End Function
+
+        Private Shared Function SequenceOf(ByVal row As DataRow) As Integer
+            If IsDBNull(row("Sequence")) OrElse Convert.ToString(row("Sequence")) = "" Then Return 0
+            Return Convert.ToInt32(row("Sequence"))
         End Function
 
         Public Sub UpdateSettlementPayment(ByVal PaymentFile As DataTable) Implements ISDFCPService.UpdateSettlementPayment

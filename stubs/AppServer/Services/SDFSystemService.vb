@@ -75,7 +75,7 @@ Namespace Services
         End Function
 
         Public Function GetTransactionCodeDetail(ByVal arg0 As String, ByVal TranCode As String) As DataTable Implements ISDFSystemService.GetTransactionCodeDetail
-            Return Filtered(Table("GetTransactionCodeDetail").Clone())
+            Return Filtered(Table("GetTransactionCodeDetail").Clone(), "qTrnCode", TranCode)
         End Function
 
         Public Sub UpdateaaAAANotification(ByVal dtNotification As dsSDFSystem.aaAAANotificationDataTable) Implements ISDFSystemService.UpdateaaAAANotification

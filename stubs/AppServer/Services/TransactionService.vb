@@ -91,7 +91,7 @@ Namespace Services
         End Function
 
         Public Function GetEvtDeclareTrnByID(ByVal EvtDeclareID As String) As DsProEqtBo.BoEqtEvtDeclareTrnDataTable Implements ITransactionService.GetEvtDeclareTrnByID
-            Return ListRows(New DsProEqtBo.BoEqtEvtDeclareTrnDataTable, "qEvtDeclareID", KeyOrAll(EvtDeclareID))
+            Return ListRows(New DsProEqtBo.BoEqtEvtDeclareTrnDataTable, "qEvtDeclareID", If(EvtDeclareID, ""))
         End Function
 
         Public Function GetEvtDeclareTrnListNStatus(ByVal ExDate As Date, ByVal Cycle As Integer) As DataTable Implements ITransactionService.GetEvtDeclareTrnListNStatus
@@ -243,7 +243,8 @@ Namespace Services
             Dim evtID As String = ""
             For Each row As DataRow In dsTrn.Rows
                 If row.RowState = DataRowState.Deleted Then Continue For
-                If IsDBNull(row("qEvtDeclareID")) OrElse CStr(row("qEvtDeclareID")) = "" Then row("qEvtDeclareID") = NextNo("EVD")
+                ' A new event comes marked N (declared) or L (live) and is numbered here.
+                If IsDBNull(row("qEvtDeclareID")) OrElse {"", "N", "L"}.Contains(CStr(row("qEvtDeclareID"))) Then row("qEvtDeclareID") = NextNo("EVD")
                 evtID = CStr(row("qEvtDeclareID"))
             Next
             Save(dsTrn)

@@ -9,6 +9,10 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             AutoScroll = True
+            ' Mono gives a scroll bar a range ending below 0 when the content is 0 wide or high and the
+            ' panel is briefly narrower than a scroll bar, then fails hiding it ("'0' is not a valid value
+            ' for 'Value'"); a margin of 1 keeps the content at least 1 wide and high.
+            AutoScrollMargin = New System.Drawing.Size(1, 1)
         End Sub
 
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()

@@ -14,6 +14,14 @@ Namespace DevExpress.XtraTab
 
         Public Property TabControl As XtraTabControl
 
+        ' Mono's TabControl reads its old selected index while a page holding its form's active
+        ' control is taken out: the tab control becomes the active control first.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            Dim owner As Form = If(disposing AndAlso Parent IsNot Nothing, FindForm(), Nothing)
+            If owner IsNot Nothing AndAlso owner.ActiveControl IsNot Nothing AndAlso Contains(owner.ActiveControl) Then owner.ActiveControl = Parent
+            MyBase.Dispose(disposing)
+        End Sub
+
         ' A hidden page leaves its control's headers but stays in its TabPages.
         Public Property PageVisible As Boolean
             Get

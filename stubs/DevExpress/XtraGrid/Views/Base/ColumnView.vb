@@ -612,6 +612,9 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub SelectRow(rowHandle As Integer)
             If Not IsValidRowHandle(rowHandle) OrElse m_Selected.Contains(rowHandle) Then Return
+            Dim changing As New DevExpress.Data.SelectionChangingEventArgs(System.ComponentModel.CollectionChangeAction.Add, rowHandle)
+            RaiseEvent SelectionChanging(Me, changing)
+            If changing.Cancel Then Return
             m_Selected.Add(rowHandle)
             SelectionDone(System.ComponentModel.CollectionChangeAction.Add, rowHandle)
         End Sub

@@ -1,0 +1,154 @@
+Imports DevExpress.XtraEditors
+Imports ObreRo
+
+' The bond deal entry screens and the stock security wizard that the ribbon handlers of
+' FormOnePortFolioMain.3.vb (and the BOND and PRIVATE BANKING pages) open, each created as its
+' handler creates it, driven through its own editors and buttons against the server stand-in.
+Public Class ScreensOfPiece3BondTests
+
+    ' ---- Bond deal entry ----
+
+    <Fact>
+    Public Sub BondDealEntryFromPortfolioOffersBuyAndSellAndAsksForTheStock()
+        SignIn()
+        Dim oUc As New UcRBBondTransaction
+        oUc.set_Flag(False)
+        Tab(oUc, "Bond Deal Entry", Sub()
+                                        Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(oUc, "CmbBndTranMode")
+                                        Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
+                                        Assert.False(Find(Of TextEdit)(oUc, "TxtDealerName").Enabled)
+                                        Assert.True(Find(Of DateEdit)(oUc, "dtpAccDate").Enabled)
+                                        ' Saving with no stock chosen is refused.
+                                        Press(oUc, "btnBondSave")
+                                        Assert.Contains(MYLanguage.Str_StockCodeRequired, Messages)
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BondTransactionFromBondPageAlsoOffersEditAndResetKeepsIt()
+        SignIn()
+        Dim UC As New UcRBBondTransaction
+        UC.set_Flag(True)
+        Tab(UC, "Bond Transaction Screen", Sub()
+                                               Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
+                                               Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
+                                               Assert.True(Find(Of TextEdit)(UC, "TxtDealerName").Enabled)
+                                               Assert.False(Find(Of DateEdit)(UC, "dtpAccDate").Enabled)
+                                               Press(UC, "btnReset")
+                                               Assert.Equal(3, mode.Properties.Items.Count)
+                                               Assert.Equal(0, mode.SelectedIndex)
+                                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BondWholeSaleDealEntryFromPortfolioOffersBuyAndSellAndAsksForTheStock()
+        SignIn()
+        Dim oUc As New UcRBBondTransactionRetailnWS
+        oUc.Flag = False
+        Tab(oUc, "Bond WholeSale Deal Entry", Sub()
+                                                  Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(oUc, "CmbBndTranMode")
+                                                  Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
+                                                  Assert.True(Find(Of DateEdit)(oUc, "dtpAccDate").Enabled)
+                                                  Press(oUc, "btnBondSave")
+                                                  Assert.Contains(MYLanguage.Str_StockCodeRequired, Messages)
+                                              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BondWholeSaleTransactionFromBondPageAlsoOffersEdit()
+        SignIn()
+        Dim UC As New UcRBBondTransactionRetailnWS
+        UC.Flag = True
+        Tab(UC, "Bond Transaction WholeSale Screen", Sub()
+                                                         Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
+                                                         Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
+                                                         Assert.False(Find(Of DateEdit)(UC, "dtpAccDate").Enabled)
+                                                     End Sub)
+    End Sub
+
+    ' ---- Stock security wizard ----
+
+    <Fact>
+    Public Sub StockSecurityWizardDuplicatesAnEquityUnderANewCode()
+        SignIn()
+        Dim frm As New FormStockWizard
+        Dim newCode As String = "DUP" & DateTime.Now.ToString("HHmmssfff")
+        Dim trail As New List(Of String)
+        OpenDialog(frm, Sub()
+                            Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(frm, "Wizard")
+                            Find(Of RadioGroup)(frm, "RadioGrpStep1").SelectedIndex = 4
+                            Find(Of RadioGroup)(frm, "RadioGrpMode").SelectedIndex = 2
+                            Find(Of FendarenControls.FendarenLookUpEdit)(frm, "CmbStockCode").SetMyValue("H19FEQ1")
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            trail.Add(wizard.SelectedPage.Name)
+                            Assert.Equal("Sample Plantation Berhad", Find(Of TextEdit)(frm, "TxtDupOriName").Text)
+                            ' No new code, name or description: the page's rules keep it.
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            trail.Add(wizard.SelectedPage.Name)
+                            Find(Of TextEdit)(frm, "TxtDupNewCode").Text = newCode
+                            Find(Of TextEdit)(frm, "TxtDupNewName").Text = "Sample Plantation Rights"
+                            Find(Of TextEdit)(frm, "TxtDupNewDesc").Text = "Rights of the sample plantation"
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            trail.Add(wizard.SelectedPage.Name)
+                            WizardButton(wizard, wizard.FinishText).PerformClick()
+                        End Sub)
+        Assert.Equal({"PageDuplicate", "PageDuplicate", "CompletionWizardPage1"}, trail)
+        Assert.Contains(MYLanguage.Str_EqtSuccessfulSaved, Messages)
+        Dim saved As DataRow = AppServer.Store.Table("aaAAASecuritySdf").Select().Single(Function(r) Convert.ToString(r("qStockCode")) = newCode)
+        Assert.Equal("Sample Plantation Rights", saved("StockName"))
+        Assert.Equal("Rights of the sample plantation", saved("Description"))
+        Assert.Equal("MYR", saved("StockCurrency"))
+        Dim equity As DataRow = AppServer.Store.Table("aaEqtSecurityPdf").Select().Single(Function(r) Convert.ToString(r("qEqtLink")) = newCode)
+        Assert.Equal("MAIN", equity("Board"))
+        Assert.Equal(100D, CDec(equity("LotRoundingOverwrite")))
+    End Sub
+
+    ' ---- Helpers ----
+
+    ''' <summary>The wizard's command button that shows the given text.</summary>
+    Private Shared Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button
+        Dim found As Button = AllControls(wizard).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text = text)
+        Assert.True(found IsNot Nothing, "no button " & text & " on page " & wizard.SelectedPage.Name & " (messages: " & String.Join(" | ", Messages) & ")")
+        Return found
+    End Function
+
+    ''' <summary>Opens the screen in a tab as its ribbon handler does; message boxes the screen shows while it
+    ''' loads (before the tab host is shown) are closed and recorded too.</summary>
+    Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
+        Dim loading As Boolean = True
+        Dim closer As New Timer With {.Interval = 100}
+        Dim early As New List(Of String)
+        AddHandler closer.Tick, Sub()
+                                    If Not loading Then Return
+                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If open.GetType().Name.Contains("MessageBox") Then
+                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
+                                            open.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Dim failure As Exception = Nothing
+        Try
+            OpenTab(screen, title, Sub()
+                                       loading = False
+                                       Try
+                                           Assert.Empty(early)
+                                           stepOnScreen()
+                                           If Environment.GetEnvironmentVariable("H19F_SHOT") IsNot Nothing Then
+                                               Application.DoEvents()
+                                               Diagnostics.Process.Start("import", "-window root " & Environment.GetEnvironmentVariable("H19F_SHOT") & title.Replace(" ", "") & ".png").WaitForExit()
+                                           End If
+                                       Catch ex As Exception
+                                           ' A failed step closes the tab host, then fails the test.
+                                           failure = ex
+                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
+                                       End Try
+                                   End Sub)
+        Finally
+            closer.Stop()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
+    End Sub
+End Class
