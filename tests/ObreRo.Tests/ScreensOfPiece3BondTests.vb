@@ -66,6 +66,48 @@ Public Class ScreensOfPiece3BondTests
                                                      End Sub)
     End Sub
 
+    ' ---- Front office batch upload ----
+
+    <Fact>
+    Public Sub FoBatchUploadListsTheSourcesAndRefusesToUploadAMissingFile()
+        SignIn()
+        Dim oUC As New UcRPFOBatchUpload
+        Tab(oUC, "FO Batch Upload", Sub()
+                                        ' No upload folder set up here: every source is listed with no file for the value date.
+                                        Press(oUC, "BtnRefresh")
+                                        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "GridControl1").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                        Dim sources As List(Of String) = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qSourceID"))).ToList()
+                                        Dim files As List(Of String) = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "FileName"))).ToList()
+                                        Assert.Equal({"EQTUPLOAD", "BRKFILE"}, sources)
+                                        Assert.Equal({"File Not Found", "File Not Found"}, files)
+                                        ' The highlighted source has no file: the upload is refused.
+                                        view.FocusedRowHandle = 1
+                                        Messages.Clear()
+                                        Press(oUC, "BtnUpload")
+                                        Assert.Equal({"File Not Found For BRKFILE!"}, Messages.ToArray())
+                                    End Sub)
+    End Sub
+
+    ' ---- Bond edit / reversal wizard ----
+
+    <Fact>
+    Public Sub BondEditReversalWizardWorksOnBondsAndNeedsTheCriteriaFilled()
+        SignIn()
+        Dim oForm As New FormEditReversalWizard
+        oForm.Init()
+        Dim trail As New List(Of String)
+        OpenDialog(oForm, Sub()
+                              Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(oForm, "WizardEditReversalTran")
+                              WizardButton(wizard, wizard.NextText).PerformClick()
+                              trail.Add(wizard.SelectedPage.Name)
+                              Assert.Equal("BND", Find(Of ComboBoxEdit)(oForm, "CmbProduct").EditValue)
+                              ' No action or search option chosen: the criteria page keeps the wizard.
+                              WizardButton(wizard, wizard.NextText).PerformClick()
+                              trail.Add(wizard.SelectedPage.Name)
+                          End Sub)
+        Assert.Equal({"PgTrnCriteria", "PgTrnCriteria"}, trail)
+    End Sub
+
     ' ---- Stock security wizard ----
 
     <Fact>
@@ -103,6 +145,29 @@ Public Class ScreensOfPiece3BondTests
         Assert.Equal(100D, CDec(equity("LotRoundingOverwrite")))
     End Sub
 
+    <Fact>
+    Public Sub PropertySdfWizardRefusesToDuplicateAForexOrEditWithNoStockChosen()
+        SignIn()
+        Dim frmSdfPropery As FormStockWizard
+        frmSdfPropery = New FormStockWizard
+        Dim trail As New List(Of String)
+        OpenDialog(frmSdfPropery, Sub()
+                                      Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(frmSdfPropery, "Wizard")
+                                      ' Duplicating is offered for bond, cash, derivative, equity and unit trust only.
+                                      Find(Of RadioGroup)(frmSdfPropery, "RadioGrpStep1").SelectedIndex = 5
+                                      Find(Of RadioGroup)(frmSdfPropery, "RadioGrpMode").SelectedIndex = 2
+                                      WizardButton(wizard, wizard.NextText).PerformClick()
+                                      trail.Add(wizard.SelectedPage.Name)
+                                      ' Editing needs a stock chosen first.
+                                      Find(Of RadioGroup)(frmSdfPropery, "RadioGrpStep1").SelectedIndex = 4
+                                      Find(Of RadioGroup)(frmSdfPropery, "RadioGrpMode").SelectedIndex = 1
+                                      WizardButton(wizard, wizard.NextText).PerformClick()
+                                      trail.Add(wizard.SelectedPage.Name)
+                                  End Sub)
+        Assert.Equal({"SecurityType", "SecurityType"}, trail)
+        Assert.Equal({MYLanguage.Str_DuplicateFunctionOnlyEQTBndCshDev}, Messages.ToArray())
+    End Sub
+
     ' ---- Helpers ----
 
     ''' <summary>The wizard's command button that shows the given text.</summary>
@@ -136,10 +201,6 @@ Public Class ScreensOfPiece3BondTests
                                        Try
                                            Assert.Empty(early)
                                            stepOnScreen()
-                                           If Environment.GetEnvironmentVariable("H19F_SHOT") IsNot Nothing Then
-                                               Application.DoEvents()
-                                               Diagnostics.Process.Start("import", "-window root " & Environment.GetEnvironmentVariable("H19F_SHOT") & title.Replace(" ", "") & ".png").WaitForExit()
-                                           End If
                                        Catch ex As Exception
                                            ' A failed step closes the tab host, then fails the test.
                                            failure = ex

@@ -395,7 +395,8 @@ Public Class ScreensOfPiece3TransactionTests
         Dim oUC As New UcRPEQTDealEntryScr
         Tab(oUC, "Equity Deal Entry Screen", Sub()
                                                  Dim deals As DataTable = CType(Find(Of GridControl)(oUC, "GridMst").DataSource, DataTable)
-                                                 ' Nothing chosen: the deal is not staged.
+                                                 ' Entry by hand; nothing chosen yet: the deal is not staged.
+                                                 Press(oUC, "BtnEntry")
                                                  Press(oUC, "BtnSaveToGrid")
                                                  Assert.Equal(0, deals.Rows.Count)
 
@@ -413,6 +414,21 @@ Public Class ScreensOfPiece3TransactionTests
                                                  Assert.Equal(1000D, Convert.ToDecimal(staged("UnitFaceValue")))
                                                  Assert.NotEqual("", Convert.ToString(staged("qEventTrxID")))
                                              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RollTransactionAsksBeforeRollingARangeLongerThanTheThresholdAndStopsWhenCancelled()
+        SignIn()
+        Dim oUc As New UcRPRollTransaction
+        Tab(oUc, "Roll Transaction Screen", Sub()
+                                                Find(Of DateEdit)(oUc, "dtpEndDate").DateTime = #12/10/2026#
+                                                Find(Of DateEdit)(oUc, "dtpStartdate").DateTime = #10/1/2026#
+                                                Answers.Enqueue(DialogResult.Cancel)
+                                                Press(oUc, "BtnRolling")
+                                                Assert.Contains("The selected Start Date is more than 30 days earlier than End Date. Processing may take longer." & vbCrLf & vbCrLf & "Do you want to continue?", Messages)
+                                                ' Cancelled: nothing else is run or shown.
+                                                Assert.Single(Messages)
+                                            End Sub)
     End Sub
 
     Private Shared Sub RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action)

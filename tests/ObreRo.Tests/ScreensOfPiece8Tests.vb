@@ -688,6 +688,33 @@ Public Class ScreensOfPiece8Tests
                                       End Sub)
     End Sub
 
+    ' ---- Equity: pool fund allocation ----
+
+    <Fact>
+    Public Sub PoolFundAllocationListsTheTradesAndTakesBackAnAllocationOnlyWhenConfirmed()
+        SignIn()
+        Dim ucTemp As New UcRSPFAllocation
+        Tab(ucTemp, "Pool Fund Allocation", Sub()
+                                                 Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridTrade")
+                                                 Assert.Equal(New String() {"P8STK1", "P8STK2"}, Column(grid, "qStockCode").ToArray())
+                                                 Assert.Equal(New String() {"Allocated", "Pending"}, Column(grid, "AlloStatus").ToArray())
+                                                 Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                 Dim action As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit = grid.RepositoryItems.OfType(Of DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)().First()
+                                                 Dim raise As MethodInfo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                 ' Redoing an allocated buy: answered No, the allocation stays.
+                                                 view.FocusedRowHandle = 0
+                                                 Answers.Enqueue(DialogResult.No)
+                                                 raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
+                                                 Assert.Equal("Allocated", Column(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus")(0))
+                                                 ' Answered Yes, it is taken back and the list reloads.
+                                                 view.FocusedRowHandle = 0
+                                                 Answers.Enqueue(DialogResult.Yes)
+                                                 raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
+                                                 Assert.Contains("All allocation of this row has been deleted.", Messages)
+                                                 Assert.Equal(New String() {"Pending", "Pending"}, Column(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus").ToArray())
+                                             End Sub)
+    End Sub
+
     ' ---- helpers ----
 
     Private Shared m_Failure As Exception

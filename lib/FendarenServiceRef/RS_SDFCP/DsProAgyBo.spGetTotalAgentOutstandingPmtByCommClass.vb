@@ -6,7 +6,7 @@ Namespace RS_SDFCP
             Inherits FendarenDataTable(Of spGetTotalAgentOutstandingPmtByCommClassRow)
 
             Public Sub New()
-                MyBase.New("spGetTotalAgentOutstandingPmtByCommClass", "AgentName", GetType(String), "CoBankAccNo", GetType(String), "Currency", GetType(String), "GrossAmtPayable", GetType(Decimal), "NetAmtPayable", GetType(Decimal), "PayFlag", GetType(String), "PaymentRef", GetType(String), "PaymentStatus", GetType(String), "SelectFlag", GetType(String), "TaxAmt", GetType(Decimal), "WTHRate", GetType(Decimal), "qAgentCode", GetType(String))
+                MyBase.New("spGetTotalAgentOutstandingPmtByCommClass", "AgentName", GetType(String), "CoBankAccNo", GetType(String), "Currency", GetType(String), "GrossAmtPayable", GetType(Decimal), "NetAmtPayable", GetType(Decimal), "PayFlag", GetType(String), "PaymentRef", GetType(String), "PaymentStatus", GetType(String), "SelectFlag", GetType(String), "TaxAmt", GetType(Decimal), "WTHRate", GetType(Decimal), "qAgentCode", GetType(String), "CloseDate", GetType(DateTime), "CommType", GetType(String))
             End Sub
 
             Public Function NewspGetTotalAgentOutstandingPmtByCommClassRow() As spGetTotalAgentOutstandingPmtByCommClassRow

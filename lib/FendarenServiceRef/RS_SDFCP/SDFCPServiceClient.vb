@@ -324,7 +324,7 @@ Namespace RS_SDFCP
             Return Channel.GetSelectedIssueSize(StockCode, StartDate, EndDate)
         End Function
 
-        Public Function GetTotalAgentOutstandingPayment(ByVal arg0 As Date, ByVal AgentCode As String, ByVal ComAssetClass As String, ByVal BusinessType As String) As DataTable Implements ISDFCPService.GetTotalAgentOutstandingPayment
+        Public Function GetTotalAgentOutstandingPayment(ByVal arg0 As Date, ByVal AgentCode As String, ByVal ComAssetClass As String, ByVal BusinessType As String) As DsProAgyBo.spGetTotalAgentOutstandingPmtByCommClassDataTable Implements ISDFCPService.GetTotalAgentOutstandingPayment
             Return Channel.GetTotalAgentOutstandingPayment(arg0, AgentCode, ComAssetClass, BusinessType)
         End Function
 

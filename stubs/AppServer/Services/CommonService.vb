@@ -58,10 +58,17 @@ Namespace Services
         End Function
 
         Public Function RunQuery(Optional ByVal strSQL As String = "") As DataSet Implements ICommonService.RunQuery
-            ' A plain SELECT of one stored table gives one table of the selected columns.
-            Dim query As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+(.+?)\s+from\s+(\w+)(?:\s+where\s+(.+?))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
+            ' A plain SELECT of columns of one stored table (no TOP, ORDER BY or GROUP BY) gives one table of the selected columns.
+            Dim query As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+(?!top\s|distinct\s)([\w\[\]=.]+(?:\s*,\s*[\w\[\]=.]+)*)\s+from\s+(\w+)(?:\s+where\s+((?:(?!\border\s+by\b|\bgroup\s+by\b).)+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
             Dim result As New DataSet("RunQuery")
-            If query.Success Then result.Tables.Add(Store.LookUp(New DataTable(query.Groups(2).Value), query.Groups(1).Value.Replace(","c, "|"c), query.Groups(2).Value, "", query.Groups(3).Value, "", ""))
+            If query.Success Then
+                Dim selected As DataTable = Store.LookUp(New DataTable(query.Groups(2).Value), query.Groups(1).Value.Replace(","c, "|"c), query.Groups(2).Value, "", query.Groups(3).Value, "", "")
+                ' A selected column the stored table does not keep comes back empty, as text.
+                For Each name As String In query.Groups(1).Value.Split(","c).Select(Function(c) c.Split("="c)(0).Trim().Trim("["c, "]"c))
+                    If name <> "" AndAlso name <> "*" AndAlso Not selected.Columns.Contains(name) Then selected.Columns.Add(name, GetType(String))
+                Next
+                result.Tables.Add(selected)
+            End If
             Return result
         End Function
 

@@ -41,7 +41,16 @@ Namespace Services
             Delete("aaAAASecurityMarginCatSdf", "HistoryDate", HistoryDate, "qStockCode", qStockCode, "StockCategory", StockCategory, "Currency", Currency)
         End Sub
 
+        ''' <summary>Takes back the allocations of the stock's buy (SP) or sell (SS) trades: the summary row of the stock
+        ''' and trade code shows as allocated no more.</summary>
         Public Sub DeletePoolAllocationByStock_TrnCode(ByVal Stock As String, ByVal SS As String) Implements IRadarStockService.DeletePoolAllocationByStock_TrnCode
+            Dim summary As DataTable = Table("PoolFundAllocationSummary")
+            SyncLock summary
+                For Each row As DataRow In summary.Rows
+                    If row.RowState = DataRowState.Deleted OrElse Not Same(row("qStockCode"), Stock) Then Continue For
+                    If (Convert.ToString(row("qTrnCode")).ToUpper() = "BUY") = (SS = "SP") Then row("AlloStatus") = "Pending"
+                Next
+            End SyncLock
         End Sub
 
         Public Sub DeleteStrategyOrders() Implements IRadarStockService.DeleteStrategyOrders

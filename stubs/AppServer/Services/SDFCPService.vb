@@ -332,8 +332,8 @@ Namespace Services
         End Function
 
         ''' <summary>The outstanding agent payments of the agent and asset class ("%%" for all) and business type ("-1" for all).</summary>
-        Public Function GetTotalAgentOutstandingPayment(ByVal arg0 As Date, ByVal AgentCode As String, ByVal ComAssetClass As String, ByVal BusinessType As String) As DataTable Implements ISDFCPService.GetTotalAgentOutstandingPayment
-            Return Filtered(Table("GetTotalAgentOutstandingPayment").Clone(), "qAgentCode", AgentCode, "qCommAssetClass", ComAssetClass, "BusinessType", If(BusinessType = "-1", Nothing, BusinessType))
+        Public Function GetTotalAgentOutstandingPayment(ByVal arg0 As Date, ByVal AgentCode As String, ByVal ComAssetClass As String, ByVal BusinessType As String) As DsProAgyBo.spGetTotalAgentOutstandingPmtByCommClassDataTable Implements ISDFCPService.GetTotalAgentOutstandingPayment
+            Return Filtered(New DsProAgyBo.spGetTotalAgentOutstandingPmtByCommClassDataTable, "qAgentCode", AgentCode, "qCommAssetClass", ComAssetClass, "BusinessType", If(BusinessType = "-1", Nothing, BusinessType))
         End Function
 
         Public Function GetTrailerCommByDateAgentCommRankNCurr(ByVal EffectiveDate As Date, ByVal AgentCom As String, ByVal Rank As Integer, ByVal Currency As String) As DsProAgyBo._AgentTrailerCommSdfDataTable Implements ISDFCPService.GetTrailerCommByDateAgentCommRankNCurr
