@@ -23,7 +23,7 @@ Public Class MainWindowTests
     End Function
 
     ''' <summary>Runs the main window while the step runs; the warning message it shows on Load is read and closed.</summary>
-    Private Shared Function RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action) As List(Of String)
+    Friend Shared Function RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action) As List(Of String)
         Dim warnings As New List(Of String)
         Dim closeWarning As New Timer With {.Interval = 100}
         AddHandler closeWarning.Tick, Sub()

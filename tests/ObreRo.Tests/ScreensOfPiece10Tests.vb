@@ -275,10 +275,6 @@ Public Class ScreensOfPiece10Tests
         Assert.Equal({"Bond ratings imported for 20-Nov-2026."}, Messages)
     End Sub
 
-    Private Shared Function ListedIn(ByVal grid As GridControl, ByVal column As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
-    End Function
-
     ' PORTFOLIO > Data Access Management: New gives a user a fund group (listed after), Remove takes
     ' it off again; ticking Enable stores the DARFundGrp setting.
     <Fact>

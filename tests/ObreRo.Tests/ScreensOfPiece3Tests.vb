@@ -655,12 +655,6 @@ Public Class ScreensOfPiece3Tests
         Return found
     End Function
 
-    ''' <summary>Double-clicks the grid's rows as the user would.</summary>
-    Private Shared Sub DoubleClickGrid(ByVal grid As GridControl)
-        Dim rows As Control = CType(GetType(GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Types text into a look-up's box and presses Enter (text not in its list is offered to the screen).</summary>
     Private Shared Sub TypeInto(ByVal combo As LookUpEdit, ByVal text As String)
         Dim box As ComboBox = AllControls(combo).OfType(Of ComboBox)().First()

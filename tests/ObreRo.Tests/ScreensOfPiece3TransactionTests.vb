@@ -377,7 +377,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub TheTransferInOutButtonsOpenTheScreenInTheProductOfTheirTab()
         Dim main = MainWindowTests.StartMainWindow()
         Dim products As New List(Of String)
-        RunMainWindow(main, Sub()
+        MainWindowTests.RunMainWindow(main, Sub()
                                 Dim tabs = Find(Of DevExpress.XtraTab.XtraTabControl)(main.MdiChildren.Single(Function(f) f.Name = "FormRadarPortFolioMain"), "XtcPortFolio")
                                 For Each name As String In {"BtnRPBndTransferInOut", "BtnRPEqtTransferInOut", "BtnRPCshTransferInOut"}
                                     main.RibbonControl.Items.Cast(Of DevExpress.XtraBars.BarItem)().Single(Function(i) i.Name = name).PerformClick()
@@ -429,21 +429,6 @@ Public Class ScreensOfPiece3TransactionTests
                                                 ' Cancelled: nothing else is run or shown.
                                                 Assert.Single(Messages)
                                             End Sub)
-    End Sub
-
-    Private Shared Sub RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action)
-        Dim closeWarning As New Timer With {.Interval = 100}
-        AddHandler closeWarning.Tick, Sub()
-                                          For Each warning As FormWarningMessage In Application.OpenForms.OfType(Of FormWarningMessage)().ToArray()
-                                              If warning.Visible Then warning.BtnOK.PerformClick()
-                                          Next
-                                      End Sub
-        closeWarning.Start()
-        Answers.Enqueue(DialogResult.Yes)
-        RunModal(main, stepOnMain)
-        StopDashboard(main)
-        closeWarning.Stop()
-        Answers.Clear()
     End Sub
 
     Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)

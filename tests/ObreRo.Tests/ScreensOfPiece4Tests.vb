@@ -411,12 +411,6 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal("PC", CStr(cancelled.Single(Function(r) CStr(r("qFundCode")) = "FUND01")("OmgeoFlag")))
     End Sub
 
-    ''' <summary>Double-clicks the grid's rows as the user would.</summary>
-    Private Shared Sub DoubleClickGrid(ByVal grid As GridControl)
-        Dim rows As Control = CType(GetType(GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub BrokerViewListsAStocksHoldingsAndWorksOutTheVarianceToTheCdsBalance()
         SignIn()

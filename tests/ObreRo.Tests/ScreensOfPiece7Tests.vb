@@ -138,10 +138,6 @@ Public Class ScreensOfPiece7Tests
         Assert.Empty(Messages)
     End Sub
 
-    Private Shared Function ListedIn(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
-    End Function
-
     ' PORTFOLIO > GST Client Wizard: New without a client code saves nothing and keeps the wizard
     ' open; with one the client is saved and listed; Edit changes its contact person.
     <Fact>

@@ -588,11 +588,5 @@ Public Class ScreensOfPiece9Tests
         Return CType(grid.DataSource, DataTable).DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("qUTFTrnID"))).OrderBy(Function(id) id).ToArray()
     End Function
 
-    ''' <summary>Double-clicks the grid's rows as the user would.</summary>
-    Private Shared Sub DoubleClickGrid(ByVal grid As DevExpress.XtraGrid.GridControl)
-        Dim rows As Control = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
-    End Sub
-
 
 End Class

@@ -203,4 +203,15 @@ Public Module UiDriver
             End If
         Next
     End Sub
+
+    ''' <summary>Double-clicks the grid's rows as the user would.</summary>
+    Public Sub DoubleClickGrid(ByVal grid As DevExpress.XtraGrid.GridControl)
+        Dim rows As Control = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grid), Control)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The values of that column in the rows the grid lists (deleted rows left out).</summary>
+    Public Function ListedIn(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
+    End Function
 End Module
