@@ -50,11 +50,11 @@ Public Class FormFRXListing
 
             Dim sTrxID As String = CStr(dr("qEventTrxID"))
             If MessageBox.Show("Confirm Reverse " & sTrxID & "?", "Reverse", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
-            ' By group, every listed event of the focused row's declaration is reversed in one call.
+            ' By group, every listed event of the focused row's deal group (ParcelID) is reversed in one call.
             If m_bReversalByGroup Then
                 Dim lst As New List(Of String)
                 For Each r As DataRow In dr.Table.Rows
-                    If CStr(r("qEvtDeclareID")) = CStr(dr("qEvtDeclareID")) Then lst.Add(CStr(r("qEventTrxID")))
+                    If Convert.ToString(r("ParcelID")) = Convert.ToString(dr("ParcelID")) Then lst.Add(CStr(r("qEventTrxID")))
                 Next
                 sTrxID = String.Join(",", lst)
             End If

@@ -173,7 +173,7 @@ Partial Public Class UCRCBoCashDealEntry
         ' Profit is amount minus paid amount. For example, 1,000,000 - 985,000 gives 15,000.
         ' Writing txtInterestReceived raises its handler, which rounds the result to the
         ' settlement currency when one is chosen.
-        Me.txtInterestReceived.Text = CDbl(Me.txtAmount.Text) - CDbl(Me.tePaidAmount.Text)
+        Me.txtInterestReceived.Text = CDbl(Me.txtAmount.EditValue) - CDbl(Me.tePaidAmount.EditValue)
     End Sub
 
     Private Sub btnSellBA_Click(sender As Object, e As EventArgs) Handles btnSellBA.Click

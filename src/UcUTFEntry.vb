@@ -71,10 +71,13 @@ Partial Public Class UcUTFEntry
     Private iUpfrCalMethod, iSettLag As Integer
     Private reCalOnOff As String
     ''' <summary>
-    ''' Like the dates above, this field holds the earliest DateTime value until it is assigned.
+    ''' The business date the entry and enquiry dates start on.
     ''' </summary>
-    Private g_dtBizDate As Date
-    Private DTBreach As DataTable
-    Private iProceedSign As Integer
+    Private g_dtBizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+    Private DTBreach As New DataTable
+    ''' <summary>
+    ''' The amounts already carry their sign (a redemption's are negative), so they are stored as they are.
+    ''' </summary>
+    Private iProceedSign As Integer = 1
 
 End Class

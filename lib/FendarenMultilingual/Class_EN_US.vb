@@ -4562,7 +4562,7 @@ Public Class Class_EN_US
     Public Const Str_MissRightStockCode As String = "Miss Right Stock Code"
     Public Const Str_MJEditCurrencyCheck As String = "MJ Edit Currency Check"
     Public Const Str_MJInvalidAssetAccType As String = "MJ Invalid Asset Acc Type "
-    Public Const Str_ModeSave As String = "Mode Save"
+    Public Const Str_ModeSave As String = "Save"
     Public Const Str_ModeUpdate As String = "Mode Update"
     Public Const Str_MoneyMarket As String = "Money Market"
     Public Const str_MoneyMarketProposeTrn As String = "Money Market Propose Trn"

@@ -314,6 +314,9 @@ Public Module Store
         Dim kinds As MatchCollection = Regex.Matches(name, joinWord, RegexOptions.IgnoreCase)
         ' The table function listing a company's funds reads the fund table (the sample funds carry no company).
         If Regex.IsMatch(name, "^(dbo\.)?fn_GetFundListByCompany\('[^']*'\)$", RegexOptions.IgnoreCase) Then Return Table("aaAAAFundSdf")
+        ' A derived table, (SELECT ... FROM table ...) AS name, reads the table it selects from.
+        Dim derived As Match = Regex.Match(name, "^\(\s*select\s.+?\sfrom\s+(?:dbo\.)?(\w+)\b[^()]*\)\s*(?:as\s+)?\w+$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        If derived.Success Then Return Table(derived.Groups(1).Value)
         If kinds.Count = 0 AndAlso Not Regex.IsMatch(name, "^\S+\s+[A-Za-z]$") Then Return Table(name)
 
         Dim tables As List(Of String) = parts.ToList()

@@ -299,7 +299,7 @@ Public Class ScreensOfPiece4Tests
                    End Sub
         OpenTab(screen, "Price Upload Source", Sub()
                                                    Dim grid As GridView = screen.GridUC1._GridView
-                                                   Assert.Equal(2, grid.RowCount)
+                                                   Assert.Equal(4, grid.RowCount)
                                                    WhenShown(Of FormPriceUpload)(fill)
                                                    screen.GridUC1.BtnNew1.PerformClick()
                                                    Assert.Contains(Class_EN_US.Str_NewPriceUploadSourceAdded, Messages)
@@ -311,7 +311,7 @@ Public Class ScreensOfPiece4Tests
                                                    WhenShown(Of FormPriceUpload)(fill)
                                                    screen.GridUC1.BtnNew1.PerformClick()
                                                    Assert.Contains(Class_EN_US.Str_PriceUploadSourceAlreadyExistIntheSystem, Messages)
-                                                   Assert.Equal(3, grid.RowCount)
+                                                   Assert.Equal(5, grid.RowCount)
                                                End Sub)
         Assert.Single(AppServer.Store.Table("aaAAAPriceUploadSdf").Select("qFunctionName = 'Bursa Closing Prices'"))
     End Sub

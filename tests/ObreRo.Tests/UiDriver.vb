@@ -102,7 +102,8 @@ Public Module UiDriver
                                       Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))
                                       If nameBox Is Nothing OrElse okButton Is Nothing Then Continue For
                                       poll.Stop()
-                                      nameBox.Text = path
+                                      ' A full path, so that the folder the chooser remembers for the next one is one too.
+                                      nameBox.Text = IO.Path.GetFullPath(path)
                                       okButton.PerformClick()
                                       Return
                                   Next

@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of pBoCshDownloadAllSettledMaturityTransactionRow)
 
             Public Sub New()
-                MyBase.New("pBoCshDownloadAllSettledMaturityTransaction", "PaymentEntity", GetType(String), "Selection", GetType(String), "SettleID", GetType(String), "Total", GetType(Decimal), "TradeDate", GetType(DateTime), "TranIncome", GetType(Decimal), "TranIncomeAdj", GetType(String), "TranYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String))
+                MyBase.New("pBoCshDownloadAllSettledMaturityTransaction", "PaymentEntity", GetType(String), "SettleID", GetType(String), "TradeDate", GetType(DateTime), "TranIncome", GetType(Decimal), "TranYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String))
             End Sub
 
             Public Function NewpBoCshDownloadAllSettledMaturityTransactionRow() As pBoCshDownloadAllSettledMaturityTransactionRow

@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of pBoCshOmnibusFundsSelectRow)
 
             Public Sub New()
-                MyBase.New("pBoCshOmnibusFundsSelect", "Approved", GetType(String), "Breach", GetType(String), "CashLeft", GetType(String), "CheckExist", GetType(String), "Group", GetType(String), "Injection", GetType(String), "New", GetType(String), "Notes", GetType(String), "PaymentEntity", GetType(String), "Placed", GetType(String), "Remarks", GetType(String), "Total", GetType(Decimal), "TotalCashAvailable", GetType(String), "qFundCode", GetType(String))
+                MyBase.New("pBoCshOmnibusFundsSelect", "PaymentEntity", GetType(String), "qFundCode", GetType(String))
             End Sub
 
             Public Function NewpBoCshOmnibusFundsSelectRow() As pBoCshOmnibusFundsSelectRow

@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of pBoCshOmnibusGroupSelectRow)
 
             Public Sub New()
-                MyBase.New("pBoCshOmnibusGroupSelect", "PaymentEntity", GetType(String), "Adjustment", GetType(String), "Balance", GetType(Decimal), "Breach", GetType(String), "CPCode", GetType(String), "CashLeft", GetType(String), "CashType", GetType(String), "Currency", GetType(String), "DatePlaced", GetType(DateTime), "FIDealer", GetType(String), "Group", GetType(String), "Injection", GetType(String), "Interest", GetType(Decimal), "Maturity", GetType(String), "New", GetType(String), "Principle", GetType(String), "Rate", GetType(Decimal), "Selection", GetType(String), "Tenure", GetType(String), "TopUp", GetType(String), "Total", GetType(Decimal), "TotalCashAvailable", GetType(String), "qBankAccNo", GetType(String), "qIssuerCode", GetType(String), "qIssuerGrpCode", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("pBoCshOmnibusGroupSelect", "PaymentEntity", GetType(String), "Group_Count", GetType(Integer))
             End Sub
 
             Public Function NewpBoCshOmnibusGroupSelectRow() As pBoCshOmnibusGroupSelectRow

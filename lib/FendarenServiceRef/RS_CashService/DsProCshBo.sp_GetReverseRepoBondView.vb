@@ -6,7 +6,8 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of sp_GetReverseRepoBondViewRow)
 
             Public Sub New()
-                MyBase.New("sp_GetReverseRepoBondView", "UnitFaceValue", GetType(Decimal), "sendFreezeUnit", GetType(Decimal))
+                MyBase.New("sp_GetReverseRepoBondView", "UnitFaceValue", GetType(Decimal), "sendFreezeUnit", GetType(Decimal), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "qInvType", GetType(String),
+                           "PurchaseDate", GetType(Date), "MaturityDate", GetType(Date), "MarketPrice", GetType(Decimal), "MarketValueSC", GetType(Decimal))
             End Sub
 
             Public Function Newsp_GetReverseRepoBondViewRow() As sp_GetReverseRepoBondViewRow

@@ -20,11 +20,11 @@ Namespace RS_RadarBond
             Return Channel.AddFoBndTransactionWS(ToTable, BndStock, TranMethod, stOrderBreachID, Frequency, DealDate, ValueDate, SettCurr, CalcCoupon, CalcBuyYield, CounterParty, CalcPrice, PriceMax, LCD, NCD, FrontBack, MaturityDt, arg17, arg18, AccDate, CalcMargin, CrossTrade, PriceType, MmEditRemark, DealerName, calcMarginYield, GlobalFundCode, Totalface, TotalNetProceed, AccInt, BrokerComAmt, SettValue, Cost, OtherFees, arg34, arg35, arg36)
         End Function
 
-        Public Sub AssignVetoandLimitTable(ByVal DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
+        Public Sub AssignVetoandLimitTable(ByRef DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
             Channel.AssignVetoandLimitTable(DTSelect, BndStock, TrnMode, Days, DealDate, CrossTrade, chkCrossTrade, arg7)
         End Sub
 
-        Public Sub BndDTwithLimit(ByVal BndTrading As DataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimit
+        Public Sub BndDTwithLimit(ByRef BndTrading As DataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimit
             Channel.BndDTwithLimit(BndTrading, SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
         End Sub
 

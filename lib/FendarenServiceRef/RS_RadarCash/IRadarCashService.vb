@@ -92,7 +92,7 @@ Namespace RS_RadarCash
         <OperationContract()>
         Sub UpdatePostionTrnCashRollOverFlagByEventID(ByVal qEventTrxID As String, ByVal CshRollOverFlag As String, ByVal U_ID As String)
         <OperationContract()>
-        Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As Date, ByVal Adjustment As Date, ByVal Adjustment2 As Date, ByVal U_ID As String) As Boolean
+        Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As String, ByVal Adjustment As Decimal, ByVal Adjustment2 As Decimal, ByVal U_ID As String) As Boolean
         <OperationContract()>
         Function UploadCashPlacement(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean
         <OperationContract()>

@@ -184,7 +184,7 @@ Namespace RS_RadarCash
             Channel.UpdatePostionTrnCashRollOverFlagByEventID(qEventTrxID, CshRollOverFlag, U_ID)
         End Sub
 
-        Public Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As Date, ByVal Adjustment As Date, ByVal Adjustment2 As Date, ByVal U_ID As String) As Boolean Implements IRadarCashService.UpdatePostionTrnTranIncomeByEventID
+        Public Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As String, ByVal Adjustment As Decimal, ByVal Adjustment2 As Decimal, ByVal U_ID As String) As Boolean Implements IRadarCashService.UpdatePostionTrnTranIncomeByEventID
             Return Channel.UpdatePostionTrnTranIncomeByEventID(qEventTrxID, Adjustment, Adjustment2, U_ID)
         End Function
 

@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
     <ServiceContract()>
     Partial Public Interface IRadarDerivativeService
         <OperationContract()>
-        Sub AssignGENLimit(ByVal DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String)
+        Sub AssignGENLimit(ByRef DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String)
         <OperationContract()>
         Sub DeleteYCurve(ByVal DateValue As Date, ByVal qBenchmarkCode As String, ByVal TenorYr As String)
         <OperationContract()>

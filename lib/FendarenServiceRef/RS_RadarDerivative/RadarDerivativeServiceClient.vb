@@ -12,7 +12,7 @@ Namespace RS_RadarDerivative
             MyBase.New(binding, remoteAddress)
         End Sub
 
-        Public Sub AssignGENLimit(ByVal DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String) Implements IRadarDerivativeService.AssignGENLimit
+        Public Sub AssignGENLimit(ByRef DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String) Implements IRadarDerivativeService.AssignGENLimit
             Channel.AssignGENLimit(DTSelect, NewStockCode, TrnMode, Day, AccDate, arg5)
         End Sub
 

@@ -162,7 +162,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Function IRSCshFlow(ByVal FundCode As String, ByVal StockCode As String, ByVal arg2 As String, ByVal IRSType As String) As DsProDevBo.spGenIRSCashFlowDataTable
         <OperationContract()>
-        Sub IRSDTwithLimit(ByVal dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean)
+        Sub IRSDTwithLimit(ByRef dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean)
         <OperationContract()>
         Sub IRSFixing(ByVal DtOri As DataTable, ByVal FixDate As Date, ByVal AutoSettle As Boolean, ByVal IntInAdv As Boolean)
         <OperationContract()>

@@ -324,7 +324,7 @@ Namespace RS_RadarPortFolio
             Return Channel.IRSCshFlow(FundCode, StockCode, arg2, IRSType)
         End Function
 
-        Public Sub IRSDTwithLimit(ByVal dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean) Implements IRadarPortFolioService.IRSDTwithLimit
+        Public Sub IRSDTwithLimit(ByRef dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean) Implements IRadarPortFolioService.IRSDTwithLimit
             Channel.IRSDTwithLimit(dt, StockCode, Currency, arg3, DateDiff, BizDate, arg6)
         End Sub
 

@@ -32,7 +32,7 @@ Namespace RS_RadarReport
         <OperationContract()>
         Sub DeleteCollateEmail(ByVal txtMailGroup As String)
         <OperationContract()>
-        Sub ReportTrack(ByVal edit As String, ByVal dt As DataTable)
+        Sub ReportTrack(ByVal edit As String, ByRef dt As dsSDFGeneral.aaAAARptDataDependencyListDataTable)
         <OperationContract()>
         Function GetUserList() As DataTable
         <OperationContract()>

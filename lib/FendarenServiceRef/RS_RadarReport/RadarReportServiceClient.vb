@@ -64,13 +64,13 @@ Namespace RS_RadarReport
             Channel.DeleteCollateEmail(txtMailGroup)
         End Sub
 
-        Public Sub ReportTrack(ByVal edit As String, ByVal dt As DataTable) Implements IRadarReportService.ReportTrack
+        Public Sub ReportTrack(ByVal edit As String, ByRef dt As dsSDFGeneral.aaAAARptDataDependencyListDataTable) Implements IRadarReportService.ReportTrack
             Channel.ReportTrack(edit, dt)
         End Sub
 
         Public Event ReportTrackCompleted As EventHandler(Of System.ComponentModel.AsyncCompletedEventArgs)
 
-        Public Sub ReportTrackAsync(ByVal edit As String, ByVal dt As DataTable)
+        Public Sub ReportTrackAsync(ByVal edit As String, ByVal dt As dsSDFGeneral.aaAAARptDataDependencyListDataTable)
             Dim operation As System.ComponentModel.AsyncOperation = System.ComponentModel.AsyncOperationManager.CreateOperation(Nothing)
             Threading.ThreadPool.QueueUserWorkItem(Sub(state)
                                                        Dim failure As Exception = Nothing

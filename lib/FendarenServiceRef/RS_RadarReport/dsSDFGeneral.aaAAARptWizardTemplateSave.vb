@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of aaAAARptWizardTemplateSaveRow)
 
             Public Sub New()
-                MyBase.New("aaAAARptWizardTemplateSave", "EditorList", GetType(String), "UDParamControl", GetType(String), "UDParamDefVal", GetType(String), "UDParamList", GetType(String), "UDParamTag", GetType(String), "ViewerList", GetType(String), "nvDisplay", GetType(String), "nvProcedure", GetType(String), "nvTableName", GetType(String), "qRptType", GetType(String), "vaRptName", GetType(String), "vaRptTitle", GetType(String))
+                MyBase.New("aaAAARptWizardTemplateSave", "EditorList", GetType(String), "UDParamControl", GetType(String), "UDParamDefVal", GetType(String), "UDParamList", GetType(String), "UDParamTag", GetType(String), "ViewerList", GetType(String), "nvDisplay", GetType(String), "nvProcedure", GetType(String), "nvTableName", GetType(String), "qRptType", GetType(String), "vaRptName", GetType(String), "vaRptTitle", GetType(String), "File", GetType(String))
             End Sub
 
             Public Function NewaaAAARptWizardTemplateSaveRow() As aaAAARptWizardTemplateSaveRow

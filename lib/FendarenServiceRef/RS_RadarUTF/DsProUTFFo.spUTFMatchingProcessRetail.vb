@@ -6,7 +6,7 @@ Namespace RS_RadarUTF
             Inherits FendarenDataTable(Of spUTFMatchingProcessRetailRow)
 
             Public Sub New()
-                MyBase.New("spUTFMatchingProcessRetail", "BankCharges", GetType(Decimal), "BaseCommAmt", GetType(Decimal), "CpgCommAmt", GetType(Decimal), "CpgUpFrAmt", GetType(Decimal), "GrossProceed", GetType(Decimal), "GSTAmount", GetType(Decimal), "NetInvAmt", GetType(Decimal), "NetProceed", GetType(Decimal), "qAgentCode", GetType(String), "qCampaignCode", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "qUTFTrnID", GetType(String), "ServiceFee", GetType(Decimal), "SettleCurrency", GetType(String), "SettleDate", GetType(DateTime), "TranPrice", GetType(Decimal), "TranUnit", GetType(Decimal), "UnitRounding", GetType(Int32), "UpfrontCharge", GetType(Decimal), "UpfrontRate", GetType(Decimal), "UpfrontRebate", GetType(String), "ValueDate", GetType(DateTime), "FundName", GetType(String), "PRSOriUTFID", GetType(String), "TradeDate", GetType(DateTime))
+                MyBase.New("spUTFMatchingProcessRetail", "BankCharges", GetType(Decimal), "BaseCommAmt", GetType(Decimal), "CpgCommAmt", GetType(Decimal), "CpgUpFrAmt", GetType(Decimal), "GrossProceed", GetType(Decimal), "GSTAmount", GetType(Decimal), "NetInvAmt", GetType(Decimal), "NetProceed", GetType(Decimal), "qAgentCode", GetType(String), "qCampaignCode", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "qUTFTrnID", GetType(String), "ServiceFee", GetType(Decimal), "SettleCurrency", GetType(String), "SettleDate", GetType(DateTime), "TranPrice", GetType(Decimal), "TranUnit", GetType(Decimal), "UnitRounding", GetType(Int32), "UpfrontCharge", GetType(Decimal), "UpfrontRate", GetType(Decimal), "UpfrontRebate", GetType(Decimal), "ValueDate", GetType(DateTime), "FundName", GetType(String), "PRSOriUTFID", GetType(String), "TradeDate", GetType(DateTime))
                 SetPrimaryKey("qUTFTrnID")
             End Sub
 
@@ -233,11 +233,11 @@ Namespace RS_RadarUTF
                 End Set
             End Property
 
-            Public Property UpfrontRebate As String
+            Public Property UpfrontRebate As Decimal
                 Get
-                    Return GetValue(Of String)("UpfrontRebate")
+                    Return GetValue(Of Decimal)("UpfrontRebate")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("UpfrontRebate") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_RadarUTF
             Inherits FendarenDataTable(Of sp_GetCommisionChargesRateRow)
 
             Public Sub New()
-                MyBase.New("sp_GetCommisionChargesRate", "UpfrontRate", GetType(Decimal))
+                MyBase.New("sp_GetCommisionChargesRate", "UpfrontRate", GetType(Decimal), "sErrMsg", GetType(String), "UpfrontAmount", GetType(Decimal), "CpgUpfrontAmt", GetType(Decimal), "UpfrontTax", GetType(Decimal), "CpfUpfrontRate", GetType(Decimal), "CommAmount", GetType(Decimal), "CpgCommAmt", GetType(Decimal), "CommRate", GetType(Decimal), "CpgCommRate", GetType(Decimal), "ChargeCode", GetType(String), "RedeemFeeAmt", GetType(Decimal), "RedeemRate", GetType(Decimal))
             End Sub
 
             Public Function Newsp_GetCommisionChargesRateRow() As sp_GetCommisionChargesRateRow

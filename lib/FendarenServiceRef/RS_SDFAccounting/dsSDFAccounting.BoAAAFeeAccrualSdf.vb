@@ -6,7 +6,7 @@ Namespace RS_SDFAccounting
             Inherits FendarenDataTable(Of BoAAAFeeAccrualSdfRow)
 
             Public Sub New()
-                MyBase.New("BoAAAFeeAccrualSdf", "AssetClass", GetType(String), "BaseValue", GetType(Decimal), "CloseCycle", GetType(String), "FeeCalcMethod", GetType(String), "Formula", GetType(String), "FormulaField", GetType(String), "Frequency", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "LeapYearMethod", GetType(String), "qCurrencyCode", GetType(String), "qFeeType", GetType(String), "qFundCode", GetType(String), "qIndexBenchmark", GetType(String), "qSettleCode", GetType(String))
+                MyBase.New("BoAAAFeeAccrualSdf", "AssetClass", GetType(String), "BaseValue", GetType(String), "CloseCycle", GetType(String), "FeeCalcMethod", GetType(String), "Formula", GetType(String), "FormulaField", GetType(String), "Frequency", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "LeapYearMethod", GetType(String), "qCurrencyCode", GetType(String), "qFeeType", GetType(String), "qFundCode", GetType(String), "qIndexBenchmark", GetType(String), "qSettleCode", GetType(String))
             End Sub
 
             Public Function NewBoAAAFeeAccrualSdfRow() As BoAAAFeeAccrualSdfRow
@@ -38,11 +38,11 @@ Namespace RS_SDFAccounting
                 End Set
             End Property
 
-            Public Property BaseValue As Decimal
+            Public Property BaseValue As String
                 Get
-                    Return GetValue(Of Decimal)("BaseValue")
+                    Return GetValue(Of String)("BaseValue")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("BaseValue") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_Transaction
             Inherits FendarenDataTable(Of SBLBillingAmountTrnRow)
 
             Public Sub New()
-                MyBase.New("SBLBillingAmountTrn", "AccDate", GetType(DateTime), "BillingAmt", GetType(Decimal), "CshRollOverFlag", GetType(String), "CurrExchgRate", GetType(Decimal), "MaturityDate", GetType(DateTime), "MonthEndDate", GetType(DateTime), "Remarks", GetType(String), "RevDate", GetType(DateTime), "SCNetProceed", GetType(Decimal), "SettCurrency", GetType(String), "Status", GetType(String), "TranExpenses", GetType(Decimal), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("SBLBillingAmountTrn", "AccDate", GetType(DateTime), "BillingAmt", GetType(Decimal), "CshRollOverFlag", GetType(String), "CurrExchgRate", GetType(Decimal), "MaturityDate", GetType(DateTime), "MonthEndDate", GetType(DateTime), "Remarks", GetType(String), "RevDate", GetType(DateTime), "SCNetProceed", GetType(Decimal), "SettCurrency", GetType(String), "TranExpenses", GetType(Decimal), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function NewSBLBillingAmountTrnRow() As SBLBillingAmountTrnRow

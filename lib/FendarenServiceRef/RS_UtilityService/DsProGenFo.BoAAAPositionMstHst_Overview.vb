@@ -6,7 +6,7 @@ Namespace RS_UtilityService
             Inherits FendarenDataTable(Of BoAAAPositionMstHst_OverviewRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionMstHst_Overview")
+                MyBase.New("BoAAAPositionMstHst_Overview", "qFundCode", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "StockName", GetType(String), "UnitFaceValue", GetType(Decimal), "MarketValueFC", GetType(Decimal), "MarketValuePerc", GetType(Decimal), "UnrealisedGainsStock", GetType(Decimal), "UnrealisedGainsStockPerc", GetType(Decimal), "AvgCost", GetType(Decimal))
             End Sub
 
             Public Function NewBoAAAPositionMstHst_OverviewRow() As BoAAAPositionMstHst_OverviewRow

@@ -7,7 +7,7 @@ Namespace Services
         Implements ICapitalService
 
         Public Function CapitalInjectionDriver(ByVal Capital As DataTable, ByRef CntSuccess As Integer) As Boolean Implements ICapitalService.CapitalInjectionDriver
-            CntSuccess = Capital.Rows.Count
+            CntSuccess = Save(Capital)
             Return True
         End Function
 
@@ -17,6 +17,13 @@ Namespace Services
         End Function
 
         Public Function CurrencyTransactionDriver(ByVal FundCode As String, ByVal CurrencyCode As String, ByVal FI As String, ByVal BankAccNo As String, ByVal CalcAmount As Double, ByVal rtbRemarks As String, ByVal TransTypeLocal As String, ByVal CurrencyCodeFor As String, ByVal FIFor As String, ByVal BankAccNoFor As String, ByVal CalcAmountFor As Double, ByVal calcExchgRateFor As Double, ByVal TransTypeForeign As String, ByVal SettleLocal As Boolean, ByVal SettleForeign As Boolean, ByVal ItemIndex As Integer, ByVal TradeDate As Date, ByVal SettleDate As Date, ByVal SettledValueLocal As Double, ByVal SettledValueForeign As Double, ByVal CalcWSExchgRate As Double, ByVal calcExchgRateFor2 As Double, ByVal CalcWSProfit As Double) As Boolean Implements ICapitalService.CurrencyTransactionDriver
+            ' The transfer as its two capital legs: the local one and the foreign one.
+            Dim sTransfer As String = Store.NextNo("CCT")
+            Store.Insert("BoAAACapitalTrn", "qTransferID", sTransfer, "qFundCode", FundCode, "qCurrencyCode", CurrencyCode, "qCPCode", FI, "qBankAccNo", BankAccNo, "Amount", CalcAmount, "qTrnCode", TransTypeLocal,
+                         "AutoSettle", SettleLocal, "SettledValue", SettledValueLocal, "TradeDate", TradeDate, "SettleDate", SettleDate, "Cycle", ItemIndex, "Remarks", rtbRemarks)
+            Store.Insert("BoAAACapitalTrn", "qTransferID", sTransfer, "qFundCode", FundCode, "qCurrencyCode", CurrencyCodeFor, "qCPCode", FIFor, "qBankAccNo", BankAccNoFor, "Amount", CalcAmountFor, "qTrnCode", TransTypeForeign,
+                         "AutoSettle", SettleForeign, "SettledValue", SettledValueForeign, "TradeDate", TradeDate, "SettleDate", SettleDate, "Cycle", ItemIndex, "Remarks", rtbRemarks, "ExchgRate", calcExchgRateFor,
+                         "WSExchgRate", CalcWSExchgRate, "WSProfit", CalcWSProfit)
             Return True
         End Function
 

@@ -126,7 +126,7 @@ Namespace Services
         End Function
 
         Public Function GetFoCshBankDetail(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements ICashService.GetFoCshBankDetail
-            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable)
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", Currency)
         End Function
 
         Public Function GetMarginByqFacilityID(ByVal qFacilityId As String) As DsProGenBo.BoAAAManualJournalTrnDataTable Implements ICashService.GetMarginByqFacilityID
@@ -170,6 +170,12 @@ Namespace Services
         End Function
 
         Public Function ReverseCashMultipleEvent(ByVal TrxId As String, ByVal OverWriteAccDate As Boolean, ByVal OverWriteAccDate2 As Boolean) As Boolean Implements ICashService.ReverseCashMultipleEvent
+            ' The transactions named (comma-separated) are marked reversed.
+            Dim ids As String() = Split(If(TrxId, ""), ",")
+            If Not Table("BoAAAPositionTrn").Columns.Contains("ReversalFlag") Then Table("BoAAAPositionTrn").Columns.Add("ReversalFlag", GetType(String))
+            For Each row As DataRow In Table("BoAAAPositionTrn").Select().Where(Function(r) ids.Contains(Text(r("qEventTrxID"))))
+                row("ReversalFlag") = 1
+            Next
             Return True
         End Function
 
@@ -191,6 +197,14 @@ Namespace Services
         End Function
 
         Public Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal arg1 As String, ByVal Currency As String) As Boolean Implements ICashService.SaveFundBankDetail
+            ' The rows sent replace the cash flow details saved before for the currency.
+            Dim saved As DataTable = Table("_FoCshBankDetail")
+            SyncLock saved
+                For Each row As DataRow In saved.Select().Where(Function(r) Matches(r, {"qCurrencyCode", Currency}))
+                    row.Delete()
+                Next
+                saved.AcceptChanges()
+            End SyncLock
             Save(BankDetail)
             Return True
         End Function

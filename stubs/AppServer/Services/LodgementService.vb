@@ -63,10 +63,20 @@ Namespace Services
         End Sub
 
         Public Function Lod_TranUpload_Get(ByVal dtpUploadDateFr As String, ByVal dtpUploadDateTo As String, ByVal txtAccPolicyNo As String, ByVal CmbAgentCode As String, ByVal CmbFundGrp As String, ByVal CmbStockCode As String, ByVal cmbStatus As String) As DsProAgyBo.pvGetLodTranUploadPaidStatusDataTable Implements ILodgementService.Lod_TranUpload_Get
-            Return Rows(New DsProAgyBo.pvGetLodTranUploadPaidStatusDataTable)
+            ' The uploaded lodgements of the agent, fund, stock and status chosen (empty or %% for all), uploaded
+            ' in the date range, whose policy number holds the text typed; Rematch is the user's tick, unset.
+            Dim result As DsProAgyBo.pvGetLodTranUploadPaidStatusDataTable = ListRows(New DsProAgyBo.pvGetLodTranUploadPaidStatusDataTable, "qAgentCode", KeyOrAll(CmbAgentCode), "qFundCode", KeyOrAll(CmbFundGrp), "qStockCode", KeyOrAll(CmbStockCode), "Status", KeyOrAll(cmbStatus))
+            If Not result.Columns.Contains("Rematch") Then result.Columns.Add("Rematch", GetType(Boolean)).DefaultValue = False
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If IsDBNull(row("Rematch")) Then row("Rematch") = False
+                If Not Text(row("AccPolicyNo")).ToUpper().Contains(Text(txtAccPolicyNo).Trim().ToUpper()) OrElse Not InRange(row, "KeyInDate", CDate(dtpUploadDateFr), CDate(dtpUploadDateTo)) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub Lod_TranUpload_Delete(ByVal p1 As Integer) Implements ILodgementService.Lod_TranUpload_Delete
+            Delete("pvGetLodTranUploadPaidStatus", "LodID", p1.ToString())
         End Sub
 
         Public Sub Lod_PerformReMatchingByID(ByVal vdt_DataSource As String) Implements ILodgementService.Lod_PerformReMatchingByID

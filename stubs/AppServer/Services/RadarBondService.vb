@@ -7,8 +7,18 @@ Namespace Services
         Implements IRadarBondService
 
         Public Function AddFoBndTransaction(ByVal DTView As DataTable, ByVal BndStock As String, ByVal TranMethod As Integer, ByVal TranType As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal StockCurrency As String, ByVal Coupon As Decimal, ByVal CalcBuyYield As Double, ByVal CounterParty As String, ByVal CalcPrice As Double, ByVal PriceMax As Decimal, ByVal LCD As Date, ByVal NCD As Date, ByVal FrontBack As Boolean, ByVal MaturityDate As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal DealDate2 As Date, ByVal CalcPrice2 As Double, ByVal CrossTrade As Integer, ByVal PriceType As String, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal arg25 As Boolean, ByVal arg26 As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.AddFoBndTransaction
-            Save(DTView)
-            Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "Coupon", Coupon, "MaturityDate", MaturityDate)
+            ' One order row per fund allocated, keyed by the row's instruction number; the rows saved are returned.
+            Dim result As New dsProBndFo.FoBndPositionTrnDataTable
+            For Each row As DataRow In DTView.Rows
+                If row.RowState = DataRowState.Deleted OrElse Not DTView.Columns.Contains("qFundCode") OrElse Text(row("qFundCode")) = "" Then Continue For
+                Dim trnID As String = If(DTView.Columns.Contains("InstructionID") AndAlso Text(row("InstructionID")) <> "", Text(row("InstructionID")), "BNDTRN" & Table("FoBndPositionTrn").Rows.Count + 1)
+                Dim units As Double = If(DTView.Columns.Contains("AllocateUnit"), Num(row("AllocateUnit")), 0)
+                Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
+                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100),
+                       "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName)
+                result.Merge(Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qBndTrnID", trnID))
+            Next
+            Return result
         End Function
 
         Public Function AddFoBndTransactionWS(ByVal ToTable As DataTable, ByVal BndStock As String, ByVal TranMethod As String, ByVal stOrderBreachID As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal SettCurr As String, ByVal CalcCoupon As Decimal, ByVal CalcBuyYield As Decimal, ByVal CounterParty As String, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal FrontBack As Boolean, ByVal MaturityDt As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal AccDate As Date, ByVal CalcMargin As Decimal, ByVal CrossTrade As Integer, ByVal PriceType As String, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal calcMarginYield As Decimal, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double, ByVal arg34 As Boolean, ByVal arg35 As String, ByVal arg36 As Boolean) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.AddFoBndTransactionWS
@@ -16,12 +26,42 @@ Namespace Services
             Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "AccInt", AccInt)
         End Function
 
-        Public Sub AssignVetoandLimitTable(ByVal DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
-            Save(DTSelect)
+        Public Sub AssignVetoandLimitTable(ByRef DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
+            ' Each fund's room under its limits for the bond (no rule: no limit) in the fund's
+            ' currency at rate 1; the veto passes.
+            For Each column As String In {"Veto", "VetoErr"}
+                If Not DTSelect.Columns.Contains(column) Then DTSelect.Columns.Add(column, GetType(String))
+            Next
+            For Each column As String In {"MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Proceed"}
+                If Not DTSelect.Columns.Contains(column) Then DTSelect.Columns.Add(column, GetType(Double))
+            Next
+            If Not DTSelect.Columns.Contains("LimitFlag") Then DTSelect.Columns.Add("LimitFlag", GetType(Boolean))
+            If Not DTSelect.Columns.Contains("qFundCode") Then Return
+            For Each row As DataRow In DTSelect.Rows
+                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                Dim hasRule As Boolean, ruleMax As Double
+                Dim room As Double = AvailableLimit(Text(row("qFundCode")), BndStock, 0, hasRule, ruleMax)
+                row("Veto") = "True"
+                row("VetoErr") = ""
+                row("MaxLimit") = room
+                row("MaxLimitAdj") = room
+                row("Threshold") = room
+                row("ExchangeRate") = 1
+                row("LimitFlag") = hasRule
+                If IsDBNull(row("Proceed")) Then row("Proceed") = 0
+            Next
         End Sub
 
-        Public Sub BndDTwithLimit(ByVal BndTrading As DataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimit
-            Save(BndTrading)
+        Public Sub BndDTwithLimit(ByRef BndTrading As DataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimit
+            ' The allocation table the screens fill: fund, units, values and the limit and veto
+            ' columns (filled for the funds already in it).
+            For Each column As String In {"qFundCode", "qRepID", "InstructionID", "qInvType", "UpFlag"}
+                If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(column, GetType(String))
+            Next
+            For Each column As String In {"AllocateUnit", "TTLUnit", "MarketValue", "WSCost", "PricetoClient", "YieldtoClient", "Proceed"}
+                If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(column, GetType(Double)).DefaultValue = 0.0
+            Next
+            AssignVetoandLimitTable(BndTrading, SelStkCode, Mode, Tenor, ImpairDate)
         End Sub
 
         Public Sub BondEVT(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal ImpairDate As Date, ByVal arg5 As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal arg10 As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal arg19 As Integer, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal arg25 As String, ByVal Comment As String, ByVal arg27 As String, ByVal arg28 As String, ByVal arg29 As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal arg35 As String) Implements IRadarBondService.BondEVT

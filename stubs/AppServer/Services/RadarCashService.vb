@@ -7,7 +7,8 @@ Namespace Services
         Implements IRadarCashService
 
         Public Function CheckCashFlowExists(ByVal arg0 As String, ByVal Currency As String) As Boolean Implements IRadarCashService.CheckCashFlowExists
-            Return True
+            ' Whether cash flow details were saved for the fund(s) and currency.
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", Currency).Rows.Count > 0
         End Function
 
         Public Sub ClearPlacements(ByVal arg0 As Integer) Implements IRadarCashService.ClearPlacements
@@ -102,7 +103,7 @@ Namespace Services
         End Function
 
         Public Function GetCshFlowByIDDateFundNType(ByVal arg0 As String, ByVal TBDate As Date, ByVal KeyValue As String, ByVal arg3 As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCshFlowByIDDateFundNType
-            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable)
+            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "qFundCode", AllOr(KeyValue))
         End Function
 
         Public Function GetCshMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProCshFo.GetCshMstFundViewDataTable Implements IRadarCashService.GetCshMstFundView
@@ -158,7 +159,7 @@ Namespace Services
         End Function
 
         Public Function GetRCBankDetails(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal Currency As String) As DsProCshFo.sp_GenRCBankDetailDataTable Implements IRadarCashService.GetRCBankDetails
-            Return Filtered(New DsProCshFo.sp_GenRCBankDetailDataTable)
+            Return Filtered(New DsProCshFo.sp_GenRCBankDetailDataTable, "qCurrencyCode", Currency)
         End Function
 
         Public Function GetRepoMaturityByPaymentEntity(ByVal DatePlaced As Date, ByVal PaymentEntity As String) As DsProCshFo.sp_GetRepoMaturityByPaymentEntityDataTable Implements IRadarCashService.GetRepoMaturityByPaymentEntity
@@ -190,8 +191,9 @@ Namespace Services
         Public Sub UpdatePostionTrnCashRollOverFlagByEventID(ByVal qEventTrxID As String, ByVal CshRollOverFlag As String, ByVal U_ID As String) Implements IRadarCashService.UpdatePostionTrnCashRollOverFlagByEventID
         End Sub
 
-        Public Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As Date, ByVal Adjustment As Date, ByVal Adjustment2 As Date, ByVal U_ID As String) As Boolean Implements IRadarCashService.UpdatePostionTrnTranIncomeByEventID
-            Return True
+        Public Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As String, ByVal Adjustment As Decimal, ByVal Adjustment2 As Decimal, ByVal U_ID As String) As Boolean Implements IRadarCashService.UpdatePostionTrnTranIncomeByEventID
+            ' The maturity's income becomes the adjustment and its net proceeds the adjusted settle amount.
+            Return Upsert("BoAAAPositionTrn", 1, "qEventTrxID", qEventTrxID, "TranIncome", Adjustment, "SCNetProceed", Adjustment2, "KeyInBy", U_ID)
         End Function
 
         Public Function UploadCashPlacement(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean Implements IRadarCashService.UploadCashPlacement

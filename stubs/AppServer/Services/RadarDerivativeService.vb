@@ -6,8 +6,21 @@ Namespace Services
     Partial Public Class RadarDerivativeService
         Implements IRadarDerivativeService
 
-        Public Sub AssignGENLimit(ByVal DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String) Implements IRadarDerivativeService.AssignGENLimit
-            Save(DTSelect)
+        Public Sub AssignGENLimit(ByRef DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String) Implements IRadarDerivativeService.AssignGENLimit
+            ' Each fund's NAV (its latest) and the room its limits leave for the product (no rule: no
+            ' limit); the threshold is the limit itself.
+            For Each row As DataRow In DTSelect.Rows
+                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                Dim fundCode As String = Text(row("qFundCode"))
+                Dim hasRule As Boolean, ruleMax As Double
+                Dim room As Double = AvailableLimit(fundCode, NewStockCode, 0, hasRule, ruleMax)
+                row("NAV") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+                row("MaxLimit") = room
+                row("MaxLimitAdj") = room
+                row("Threshold") = room
+                row("ExchangeRate") = 1
+                row("LimitFlag") = hasRule
+            Next
         End Sub
 
         Public Sub DeleteYCurve(ByVal DateValue As Date, ByVal qBenchmarkCode As String, ByVal TenorYr As String) Implements IRadarDerivativeService.DeleteYCurve
@@ -25,7 +38,13 @@ Namespace Services
         End Function
 
         Public Sub GENEvent(ByVal DtTempPT As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal NewStockCode As String, ByVal DerType As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal MaturityDate As Date, ByVal PurchaseDate As Date, ByVal RiskCP As String, ByVal TradeCP As String, ByVal Currency As String, ByVal AssetAccType As String, ByVal ParcelAve As String, ByVal ValMethod As String, ByVal InvType As String, ByVal Price As String, ByVal Yield As String, ByVal ExcelBasis As Integer, ByVal InterestRate As String, ByVal Frequency As String, ByVal LCD As Date, ByVal NCD As Date, ByVal FirstPmtDate As Date, ByVal PmtFormula As Integer, ByVal mmRemarks As String, ByVal arg27 As String) Implements IRadarDerivativeService.GENEvent
-            Save(DtTempPT)
+            ' One position transaction a fund of the grid, all of the parcel.
+            For Each row As DataRow In DtTempPT.Rows
+                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("GEN"), "ParcelID", ParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN", "qDerType", DerType, "qTrnCode", TrnCode,
+                       "TradeDate", TradeDate, "AccDate", AccDate, "SettleDate", SettleDate, "MaturityDate", MaturityDate, "PurchaseDate", PurchaseDate, "qCPCode", TradeCP, "RiskCPCode", RiskCP, "SettCurrency", Currency,
+                       "UnitFaceValue", Num(row("UnitFaceValue")), "TranPrice", Num(Price), "GrossProceed", Num(row("GrossProceed")), "Expenses", Num(row("Expenses")), "NetProceed", Num(row("NetProceed")), "Remarks", mmRemarks)
+            Next
         End Sub
 
         Public Function GenLNKMaturity(ByVal dt2 As DataTable, ByVal MatAccDate As Date, ByVal MatSettDate As Date) As Boolean Implements IRadarDerivativeService.GenLNKMaturity
@@ -191,7 +210,16 @@ Namespace Services
         End Function
 
         Public Function UpdFWDMaturityAmt(ByVal DT As DataTable) As Boolean Implements IRadarDerivativeService.UpdFWDMaturityAmt
-            Save(DT)
+            ' Each forward sent keeps its maturity's settlement price and amount.
+            For Each sent As DataRow In DT.Rows
+                For Each row As DataRow In Table("pGetCurFWDMaturityList").Select().Where(Function(r) Same(r("qCurTrnID"), sent("qCurTrnID")))
+                    For Each column As String In {"TranPrice", "SCNetProceed"}
+                        If Not row.Table.Columns.Contains(column) Then row.Table.Columns.Add(column, GetType(String))
+                        row(column) = ToType(sent(column), row.Table.Columns(column).DataType)
+                    Next
+                Next
+            Next
+            Table("pGetCurFWDMaturityList").AcceptChanges()
             Return True
         End Function
 

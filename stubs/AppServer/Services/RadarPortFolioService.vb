@@ -14,6 +14,27 @@ Namespace Services
         End Sub
 
         Public Sub AddCouponCapitalisation(ByVal EventID As String, ByVal SCNetProceed As String, ByVal Expenses As String, ByVal AccDate As Date, ByVal Unit As String, ByVal Price As String, ByVal lstRemarks As String) Implements IRadarPortFolioService.AddCouponCapitalisation
+            ' The coupon income event is capitalised: a transaction of the capitalised amount joins its
+            ' holding, and the income event is marked capitalised (SettFlag -1) and points to it.
+            Dim income As DataRow = Table("BoAAAPositionTrn").Select().FirstOrDefault(Function(r) Same(r("qEventTrxID"), EventID))
+            If income Is Nothing Then Return
+            Dim capID As String = NextNo("CAP")
+            Dim valueOf As Func(Of String, Object) = Function(column) If(income.Table.Columns.Contains(column), income(column), Nothing)
+            Insert("BoAAAPositionTrn", "qEventTrxID", capID, "MasterBuyID", valueOf("MasterBuyID"), "qMasterID", valueOf("qMasterID"), "qFundCode", valueOf("qFundCode"), "qStockCode", valueOf("qStockCode"), "qProductType", valueOf("qProductType"), "qTrnCode", "CAP", "AccDate", AccDate, "UnitFaceValue", Unit, "TranPrice", Price, "TranBuyCapital", SCNetProceed, "TranExpenses", Expenses, "Remarks", lstRemarks)
+            MarkCapitalised(EventID, -1, capID)
+        End Sub
+
+        ' Sets the capitalised mark (SettFlag) of the income event and the capitalisation it points to.
+        Private Sub MarkCapitalised(ByVal EventID As String, ByVal flag As Integer, ByVal capID As String)
+            Dim store As DataTable = Table("BoAAAPositionTrn")
+            For Each column As String In {"SettFlag", "qVoucherID"}
+                If Not store.Columns.Contains(column) Then store.Columns.Add(column, GetType(String))
+            Next
+            For Each row As DataRow In store.Select().Where(Function(r) Same(r("qEventTrxID"), EventID))
+                row("SettFlag") = ToType(flag, store.Columns("SettFlag").DataType)
+                row("qVoucherID") = capID
+            Next
+            store.AcceptChanges()
         End Sub
 
         Public Sub AddMultiFRXTrn(ByVal DTForex As DataTable, ByVal ForexAccDate As Date) Implements IRadarPortFolioService.AddMultiFRXTrn
@@ -22,6 +43,12 @@ Namespace Services
 
         Public Sub AddMultipurposeTrn(ByVal DTHolAft As DataTable, ByVal EditType As String, ByVal ValDate As Date, ByVal AccDate As Date, ByVal Unit As Decimal, ByVal ExFaceValue As Decimal, ByVal Price As Double, ByVal Cost As Decimal, ByVal PreAcq As Decimal, ByVal Income As Decimal, ByVal Expenses As Decimal, ByVal AmortAccre As Decimal, ByVal Gains As Decimal, ByVal Impairment As Boolean, ByVal SCNetProceed As Decimal, ByVal SCNetProceed2 As Decimal, ByVal ExchgRate As Double, ByVal PurchaseYield As Double, ByVal AmortYTM As Double, ByVal RefPrice As Double, ByVal MaturityDate As Date, ByVal MatDate As Boolean, ByVal ValMethod As String, ByVal ValMethod2 As Boolean, ByVal CshAcrVal As Integer, ByVal CashAcrVal As Boolean, ByVal CPCode As String, ByVal lstRemarks As String, ByVal VoucherID As String) Implements IRadarPortFolioService.AddMultipurposeTrn
             Save(DTHolAft)
+            ' The multipurpose transaction of each holding edited (the rows sent are the holdings after it, as listed).
+            For Each row As DataRow In DTHolAft.Rows
+                Store.Insert("BoAAAMultipurposeTrn", "qMasterID", row("qMasterID"), "qFundCode", row("qFundCode"), "qStockCode", row("qStockCode"), "EditType", EditType, "ValDate", ValDate, "AccDate", AccDate,
+                             "UnitFaceValue", Unit, "Price", Price, "CostSC", Cost, "SCNetProceed", SCNetProceed, "Gains", Gains, "ExchgRate", ExchgRate, "qCPCode", CPCode, "Remarks", lstRemarks, "VoucherID", VoucherID,
+                             "UnitFaceValueAfter", row("UnitFaceValue"), "CostSCAfter", row("CostSC"))
+            Next
         End Sub
 
         Public Sub AddNewBonusFreezeTrn(ByVal dsEXTNLPROJBO As DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable) Implements IRadarPortFolioService.AddNewBonusFreezeTrn
@@ -29,6 +56,9 @@ Namespace Services
         End Sub
 
         Public Sub CouponCapitaliseReverse(ByVal EditEventID As String, ByVal ReversalDate As Date, ByVal MinValue As Date, ByVal EventID As String) Implements IRadarPortFolioService.CouponCapitaliseReverse
+            ' The capitalisation is reversed and the income event may be capitalised again.
+            TranReverse(EditEventID, ReversalDate, MinValue)
+            MarkCapitalised(EventID, 0, "")
         End Sub
 
         Public Sub DeleteEInvoiceCPByCPCode(ByVal CounterPartyCode As String) Implements IRadarPortFolioService.DeleteEInvoiceCPByCPCode
@@ -255,7 +285,18 @@ Namespace Services
         End Function
 
         Public Function GetMultiPurposeCorpEvtHolding(ByVal Stock As String, ByVal HoldBasis As Integer, ByVal ValueDate As Date, ByVal AccDate As Date) As DataTable Implements IRadarPortFolioService.GetMultiPurposeCorpEvtHolding
-            Return Listing("BoAAAPositionMstHst", "qStockCode", KeyOrAll(Stock))
+            ' Each holding of the stock: its fund, master, units and cost as numbers, the amounts to post at 0.
+            Dim result As New DataTable("GetMultiPurposeCorpEvtHolding")
+            result.Columns.Add("FundCode", GetType(String))
+            result.Columns.Add("qMasterID", GetType(String))
+            For Each name As String In {"TotalHolding", "TotalCost", "ExchangeRate", "TranUnitFaceValue", "TranCostSC", "TranCostFC", "Gains", "TaxFreeIncomeRatio", "Expenses", "Proceed"}
+                result.Columns.Add(name, GetType(Double)).DefaultValue = 0.0
+            Next
+            For Each row As DataRow In Listing("BoAAAPositionMstHst", "qStockCode", KeyOrAll(Stock)).Rows
+                Dim rate As Object = If(row.Table.Columns.Contains("ExchgRate"), ToType(row("ExchgRate"), GetType(Double)), DBNull.Value)
+                result.Rows.Add(row("qFundCode"), row("qMasterID"), ToType(row("UnitFaceValue"), GetType(Double)), ToType(row("CostSC"), GetType(Double)), If(IsDBNull(rate), 1.0, rate))
+            Next
+            Return result
         End Function
 
         Public Function GetMultiPurposeHolding(ByVal AccDate As Date, ByVal qFundCode As String, ByVal BndStock As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetMultiPurposeHolding
@@ -301,7 +342,7 @@ Namespace Services
         End Function
 
         Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal arg0 As String, ByVal arg1 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranbyAssetClassTrnCodeFundStock
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qTrnCode", arg1, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
         End Function
 
         Public Function GetTranByEventID(ByVal EditTrnID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranByEventID
@@ -350,7 +391,41 @@ Namespace Services
             Return ListRows(New DsProDevBo.spGenIRSCashFlowDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
         End Function
 
-        Public Sub IRSDTwithLimit(ByVal dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean) Implements IRadarPortFolioService.IRSDTwithLimit
+        Public Sub IRSDTwithLimit(ByRef dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean) Implements IRadarPortFolioService.IRSDTwithLimit
+            ' A table without columns gets the allocation grid's columns; then each fund row gets its
+            ' NAV (latest) and the room its limits leave for the stock (no rule: no limit).
+            If dt Is Nothing Then dt = New DataTable("IRSTrn")
+            If dt.Columns.Count = 0 Then
+                For Each name As String In {"qFundCode", "qStockCode", "qTrnCode", "qMasterID", "ParcelID", "Remarks", "ValCode", "FloatIndex", "SecFloatIndex", "Veto", "VetoErr"}
+                    dt.Columns.Add(name, GetType(String)).DefaultValue = ""
+                Next
+                For Each name As String In {"UnitFaceValue", "CummFV", "TranPrice", "FixedRate", "FloatRate", "WSProfit", "WSPrice", "ExchgRateSF", "FXExchgRate", "SCGrossProceed", "SCNetProceed", "SecondPrincipal", "SwapNetProceed", "VAT", "NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Frequency", "DayCountBasis"}
+                    dt.Columns.Add(name, GetType(Double)).DefaultValue = 0
+                Next
+                For Each name As String In {"PurchaseDate", "LCD", "NCD"}
+                    dt.Columns.Add(name, GetType(Date))
+                Next
+                For Each name As String In {"UpFlag", "LimitFlag"}
+                    dt.Columns.Add(name, GetType(Boolean))
+                Next
+            End If
+            For Each name As String In {"NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate"}
+                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(Double))
+            Next
+            If Not dt.Columns.Contains("LimitFlag") Then dt.Columns.Add("LimitFlag", GetType(Boolean))
+            If Not dt.Columns.Contains("qFundCode") Then Return
+            For Each row As DataRow In dt.Rows
+                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                Dim fundCode As String = Text(row("qFundCode"))
+                Dim hasRule As Boolean, ruleMax As Double
+                Dim room As Double = AvailableLimit(fundCode, StockCode, 0, hasRule, ruleMax)
+                row("NAV") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+                row("MaxLimit") = room
+                row("MaxLimitAdj") = room
+                row("Threshold") = room
+                row("ExchangeRate") = 1
+                row("LimitFlag") = hasRule
+            Next
         End Sub
 
         Public Sub IRSFixing(ByVal DtOri As DataTable, ByVal FixDate As Date, ByVal AutoSettle As Boolean, ByVal IntInAdv As Boolean) Implements IRadarPortFolioService.IRSFixing

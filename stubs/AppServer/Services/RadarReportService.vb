@@ -51,7 +51,7 @@ Namespace Services
         End Function
 
         Public Function GetReportWizardRecord(ByVal v_sRepID As String) As dsSDFGeneral.aaAAARepWizSdfDataTable Implements IRadarReportService.GetReportWizardRecord
-            Return Rows(New dsSDFGeneral.aaAAARepWizSdfDataTable)
+            Return Rows(New dsSDFGeneral.aaAAARepWizSdfDataTable, "qRepID", v_sRepID)
         End Function
 
         Public Function GetCollateParamSettingbyTaskID(ByVal v_iTaskID As Integer) As dsSDFGeneral._CollateParamSettingDataTable Implements IRadarReportService.GetCollateParamSettingbyTaskID
@@ -91,7 +91,25 @@ Namespace Services
             Delete("_RptMailList", "MailGroup", txtMailGroup)
         End Sub
 
-        Public Sub ReportTrack(ByVal edit As String, ByVal dt As DataTable) Implements IRadarReportService.ReportTrack
+        ''' <summary>
+        ''' The report/object links sent: EDIT records those not yet listed, DELETE removes them, READ
+        ''' answers the links of the report named (of that object too where one is named).
+        ''' </summary>
+        Public Sub ReportTrack(ByVal edit As String, ByRef dt As dsSDFGeneral.aaAAARptDataDependencyListDataTable) Implements IRadarReportService.ReportTrack
+            Dim sent As DataRow() = dt.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).ToArray()
+            Select Case UCase(edit)
+                Case "EDIT"
+                    For Each row As DataRow In sent
+                        Upsert("aaAAARptDataDependencyList", 2, "qRptName", row("qRptName"), "sp_Name", row("sp_Name"))
+                    Next
+                Case "DELETE"
+                    For Each row As DataRow In sent
+                        Delete("aaAAARptDataDependencyList", "qRptName", row("qRptName"), "sp_Name", row("sp_Name"))
+                    Next
+                Case "READ"
+                    Dim asked As DataRow = sent.FirstOrDefault()
+                    dt = Rows(New dsSDFGeneral.aaAAARptDataDependencyListDataTable, "qRptName", If(asked Is Nothing, Nothing, asked("qRptName")), "sp_Name", If(asked Is Nothing OrElse Text(asked("sp_Name")) = "", Nothing, asked("sp_Name")))
+            End Select
         End Sub
 
         Public Function GetUserList() As DataTable Implements IRadarReportService.GetUserList
@@ -140,16 +158,66 @@ Namespace Services
             Return New DataSet("ExportSupportData")
         End Function
 
+        ''' <summary>The reports (qRepID, RepDesc) that no report group of the tree holds (the tree's AWT_AW_ID keeps the report ID).</summary>
         Public Function GetUnGroupedReport() As dsSDFGeneral.paaAAARepWizSDFSelectUngroupReportIDDataTable Implements IRadarReportService.GetUnGroupedReport
-            Return Rows(New dsSDFGeneral.paaAAARepWizSDFSelectUngroupReportIDDataTable)
+            Dim result As New dsSDFGeneral.paaAAARepWizSDFSelectUngroupReportIDDataTable
+            result.Columns.Add("qRepID")
+            result.Columns.Add("RepDesc")
+            Dim tree As DataTable = Table("_ReportWizardTree")
+            Dim grouped As New HashSet(Of String)(tree.Rows.Cast(Of DataRow).Where(Function(r) tree.Columns.Contains("AWT_AW_ID")).Select(Function(r) r("AWT_AW_ID").ToString()), StringComparer.OrdinalIgnoreCase)
+            For Each r As DataRow In Table("aaAAARepWizSdf").Rows
+                If Not grouped.Contains(r("qRepID").ToString()) Then result.Rows.Add(r("qRepID"), r("RepDesc"))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
+        ''' <summary>Removes the group row and the member rows under it; False when no such group.</summary>
         Public Function RemoveReportGroup(ByVal iID As Integer) As Boolean Implements IRadarReportService.RemoveReportGroup
-            Return False
+            Dim tree As DataTable = Table("_ReportWizardTree")
+            Dim found As Boolean = tree.Rows.Cast(Of DataRow).Any(Function(r) Val(r("AWT_ID").ToString()) = iID)
+            For Each r In tree.Rows.Cast(Of DataRow).Where(Function(x) Val(x("AWT_ID").ToString()) = iID OrElse Val(x("AWT_AWT_ID").ToString()) = iID).ToArray()
+                tree.Rows.Remove(r)
+            Next
+            Return found
         End Function
 
+        ''' <summary>
+        ''' Stores the group row (AWT_ID 0: a new group, numbered next) and replaces its members by the
+        ''' rows of dtList (AWT_AW_ID: the report ID, AWT_Title), each under the group's AWT_ID.
+        ''' </summary>
         Public Sub SaveReportGroup(ByVal dtGroup As dsSDFGeneral._ReportWizardTreeDataTable, ByVal dtList As DataTable) Implements IRadarReportService.SaveReportGroup
-            Save(dtGroup)
+            Dim tree As DataTable = Table("_ReportWizardTree")
+            Dim nextId = Function() CInt(tree.Rows.Cast(Of DataRow).Select(Function(r) Val(r("AWT_ID").ToString())).DefaultIfEmpty(0).Max()) + 1
+            Dim g As DataRow = dtGroup.Rows(0)
+            Dim groupId As Integer = CInt(g("AWT_ID"))
+            Dim stored As DataRow = tree.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) groupId > 0 AndAlso Val(r("AWT_ID").ToString()) = groupId)
+            If stored Is Nothing Then
+                groupId = nextId()
+                stored = tree.NewRow()
+                stored("AWT_ID") = groupId
+                stored("AWT_AWT_ID") = g("AWT_AWT_ID")
+                stored("AWT_AW_ID") = g("AWT_AW_ID")
+                tree.Rows.Add(stored)
+            End If
+            stored("AWT_Title") = g("AWT_Title")
+            stored("AWT_ToolTip") = g("AWT_ToolTip")
+            stored("AWT_Icon") = g("AWT_Icon")
+            For Each r In tree.Rows.Cast(Of DataRow).Where(Function(x) Val(x("AWT_AWT_ID").ToString()) = groupId).ToArray()
+                tree.Rows.Remove(r)
+            Next
+            For Each m As DataRow In dtList.Rows
+                If m.RowState = DataRowState.Deleted Then Continue For
+                Dim added As DataRow = tree.NewRow()
+                added("AWT_ID") = nextId()
+                added("AWT_AWT_ID") = groupId
+                added("AWT_AW_ID") = m("AWT_AW_ID")
+                added("AWT_Title") = m("AWT_Title")
+                added("AWT_ToolTip") = m("AWT_Title")
+                added("AWT_Icon") = 1
+                tree.Rows.Add(added)
+            Next
+            tree.AcceptChanges()
         End Sub
 
         Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable Implements IRadarReportService.GetRptDataDependencyList
@@ -187,6 +255,7 @@ Namespace Services
         End Sub
 
         Public Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal p10 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportWizardRecord
+            Upsert("aaAAARepWizSdf", 1, "qRepID", sRptID, "RepDesc", sRptDescription, "ArrCaption", sCaption, "ArrCtlType", sCtlType, "ArrDefValue", sDefValue, "ArrParamName", sParamName, "RptPath", sRptPath, "SubSearchInfo", sSubSearch, "Visible", sParamVisible, "KeyInDate", p10, "KeyInBy", u_id)
         End Sub
 
         Public Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal p5 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportTableRecord
@@ -197,6 +266,7 @@ Namespace Services
         End Function
 
         Public Sub DeleteReportWizardRecord(ByVal CmbRptID As String) Implements IRadarReportService.DeleteReportWizardRecord
+            Delete("aaAAARepWizSdf", "qRepID", CmbRptID)
         End Sub
 
         Public Sub DeleteReportTableRecord(ByVal CmbRptID As String) Implements IRadarReportService.DeleteReportTableRecord
@@ -211,7 +281,8 @@ Namespace Services
         End Function
 
         Public Function GetReportPathByRepID(ByVal crRSBrokerConfirmationAllTran As String) As String Implements IRadarReportService.GetReportPathByRepID
-            Return ""
+            ' The report's file as the report wizard's record of that ID names it.
+            Return If(Find("RptPath", "aaAAARepWizSdf", "qRepID", crRSBrokerConfirmationAllTran), "")
         End Function
 
     End Class

@@ -299,7 +299,20 @@ Namespace Services
         End Function
 
         Public Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal arg2 As String, ByVal Exchange As String) As DataTable Implements IRadarStockService.GetFundValidBrokers
-            Return Listing("aaAAACounterPartySdf", "qCPType", "1")
+            ' One row for the fund asked: FundCode, then whether each of the user's five favourite
+            ' brokers (Broker1..5) is a counterparty that deals (type 1 broker or 3 bank).
+            Dim result As New DataTable("ValidBroker")
+            result.Columns.Add("FundCode", GetType(String))
+            Dim row As DataRow = result.NewRow()
+            row("FundCode") = FMC
+            Dim fav As DataRow = Table("_FoEqtFavBrokerPdf").Select("U_ID = '" & U_ID.Replace("'", "''") & "'").FirstOrDefault()
+            For i As Integer = 1 To 5
+                result.Columns.Add("Broker" & i, GetType(Boolean))
+                Dim broker As String = If(fav Is Nothing, "", Text(fav("Broker" & i)))
+                row(i) = {"1", "3"}.Contains(Find("qCPType", "aaAAACounterPartySdf", "qCPCode", broker))
+            Next
+            result.Rows.Add(row)
+            Return result
         End Function
 
         Public Function GetLatestLimitEngine(ByVal BS As String, ByVal arg1 As String, ByVal OrderPrice As Double, ByVal Stock As String, ByVal DT As DataTable, ByVal SaveCheck As Boolean, ByVal arg6 As Boolean) As DataTable Implements IRadarStockService.GetLatestLimitEngine
@@ -307,6 +320,15 @@ Namespace Services
         End Function
 
         Public Function GetLatestLimitEngineSingleRow(ByVal DT As DataTable, ByVal FundCode As String, ByVal Stock As String) As DataTable Implements IRadarStockService.GetLatestLimitEngineSingleRow
+            ' The stock's rows get the room left under the fund's limit as RuleMax, in units at the
+            ' row's price (unlimited without a limit rule).
+            Dim hasRule As Boolean, ruleMax As Double
+            Dim room As Double = AvailableLimit(FundCode, Stock, 0, hasRule, ruleMax)
+            For Each row As DataRow In DT.Rows
+                If row.RowState <> DataRowState.Deleted AndAlso Text(row("qStockCode")) = Stock Then
+                    row("RuleMax") = If(hasRule AndAlso Num(row("Price")) > 0, room / Num(row("Price")), room)
+                End If
+            Next
             Return DT
         End Function
 
@@ -348,7 +370,8 @@ Namespace Services
         End Function
 
         Public Function GetNAVByFund(ByVal FundCode As String) As Decimal Implements IRadarStockService.GetNAVByFund
-            Return 0
+            ' The fund's latest NAV.
+            Return CDec(Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), FundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault())
         End Function
 
         Public Function GetNAVTWRRByFundDate(ByVal GetBoBizDate As Date, ByVal qFundCode As String) As DsProGenBo.BoAAANavTwrrHstDataTable Implements IRadarStockService.GetNAVTWRRByFundDate
@@ -356,11 +379,62 @@ Namespace Services
         End Function
 
         Public Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal arg1 As Boolean) As DataTable Implements IRadarStockService.GetOrderDataTableForAllocation
-            Return Listing("FoEqtPositionTrn")
+            ' arg1: re-allocating, the quantities allocated already are the ones edited.
+            Return OrderGroupRows(Result, arg1)
         End Function
 
         Public Function GetOrderDataTableForAmendment(ByVal RefNo As String) As DataTable Implements IRadarStockService.GetOrderDataTableForAmendment
-            Return Listing("FoEqtPositionTrn", "qOrderID", KeyOrAll(RefNo))
+            Return OrderGroupRows(RefNo, False)
+        End Function
+
+        ' The orders of the order group (the order list's pick), one a fund, with the fund's name,
+        ' currency, value (its latest NAV) and holding of the stock beside them, and the quantity the
+        ' screen edits (ordered, or allocated when re-allocating); the screens work out the limits and
+        ' percentages themselves.
+        Private Function OrderGroupRows(ByVal orderGrpID As String, ByVal allocated As Boolean) As DataTable
+            Dim stored As DataTable = Listing("FoEqtPositionTrn", "OrderGrpID", KeyOrAll(orderGrpID))
+            Dim figures As String() = {"FundValue", "ERate", "CPercent", "TPercent", "CurrentHolding", "RuleMax", "Threshold", "Quantity", "OrderQty", "OrderPrice", "OrderMV", "OrderCost", "ExchgRateSF", "AlloQty", "AlloPrice", "AlloMv", "AlloCost", "VWAP", "GrossProceed", "NetProceed",
+                                       "BrokerageFee", "ClearingFee", "StampDuty", "OtherFee", "VAT", "VATF", "SalesTax", "TransactionLevy", "GSTRevCharge", "WSProfit", "WSSettledValue", "FXRate", "FXNetProceed", "MarriedBroRate"}
+            ' The figures as numbers, as the order tables hold them.
+            Dim result As New DataTable(stored.TableName)
+            For Each column As DataColumn In stored.Columns
+                result.Columns.Add(column.ColumnName, If(figures.Contains(column.ColumnName), GetType(Double), column.DataType))
+            Next
+            For Each column As String In {"FundName", "FundCurrency", "Remark", "FXCurrency", "MarriedDeal"}
+                If Not result.Columns.Contains(column) Then result.Columns.Add(column, GetType(String))
+            Next
+            For Each column As String In figures
+                If Not result.Columns.Contains(column) Then result.Columns.Add(column, GetType(Double))
+            Next
+            For Each storedRow As DataRow In stored.Rows
+                Dim copy As DataRow = result.NewRow()
+                For Each column As DataColumn In stored.Columns
+                    copy(column.ColumnName) = If(figures.Contains(column.ColumnName), CObj(Num(storedRow(column))), storedRow(column))
+                Next
+                result.Rows.Add(copy)
+            Next
+            For Each row As DataRow In result.Rows
+                Dim fundCode As String = Text(row("qFundCode"))
+                row("FundName") = Find("FundName", "aaAAAFundSdf", "qFundCode", fundCode)
+                row("FundCurrency") = Find("FundCurrency", "aaAAAFundSdf", "qFundCode", fundCode)
+                row("FundValue") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+                row("ERate") = If(Num(row("ExchgRateSF")) = 0, 1, Num(row("ExchgRateSF")))
+                row("CurrentHolding") = SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", fundCode, "qStockCode", Text(row("qStockCode")))
+                row("Quantity") = If(allocated, Num(row("AlloQty")), Num(row("OrderQty")))
+                If Num(row("OrderCost")) = 0 Then row("OrderCost") = Num(row("OrderQty")) * Num(row("OrderPrice"))
+                If Num(row("VWAP")) = 0 Then row("VWAP") = Num(row("AlloPrice"))
+                If Num(row("FXRate")) = 0 Then row("FXRate") = 1
+                If IsDBNull(row("FXCurrency")) Then row("FXCurrency") = Text(row("SettCurrency"))
+                If IsDBNull(row("MarriedDeal")) Then row("MarriedDeal") = "NO"
+                For Each column As String In {"AlloQty", "AlloPrice", "GrossProceed", "NetProceed", "BrokerageFee", "ClearingFee", "StampDuty", "OtherFee", "VAT", "VATF", "SalesTax", "TransactionLevy", "GSTRevCharge", "WSProfit", "WSSettledValue", "FXNetProceed", "MarriedBroRate"}
+                    row(column) = Num(row(column))
+                Next
+                For Each column As String In {"CPercent", "TPercent", "RuleMax", "Threshold"}
+                    row(column) = 0
+                Next
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetPoolFundAllocationSummary() As DsProEqtFo.PoolFundAllocationSummaryDataTable Implements IRadarStockService.GetPoolFundAllocationSummary
@@ -392,7 +466,29 @@ Namespace Services
         End Function
 
         Public Function GetRadarStockOrderByFund_View(ByVal FundCode As String) As DataTable Implements IRadarStockService.GetRadarStockOrderByFund_View
-            Return Listing("FoEqtPositionTrn", "qFundCode", KeyOrAll(FundCode))
+            ' The fund's equity holdings, one row a stock, ready for an order: holding, weight in the
+            ' fund's NAV at the last price, veto, and blank order figures.
+            Dim result As New DataTable("RadarStockOrderByFund")
+            For Each column As String In {"qStockCode", "StockName", "StockCurrency", "Veto", "BuySell"}
+                result.Columns.Add(column, GetType(String))
+            Next
+            For Each column As String In {"CurrentHolding", "CPercent", "ERate", "TPercent", "RuleMax", "Threshold", "OrderQty", "Price", "Broker1", "Broker2", "Broker3", "Broker4", "Broker5", "MarketValueFC", "MarketValueSC"}
+                result.Columns.Add(column, GetType(Double))
+            Next
+            result.Columns.Add("TradeDate", GetType(Date))
+            result.Columns.Add("SettleDate", GetType(Date))
+            Dim nav As Double = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), FundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+            Dim held = Table("BoAAAPositionMstHst").Select().Where(Function(r) Same(r("qFundCode"), FundCode) AndAlso Text(Find("qProductType", "aaAAASecuritySdf", "qStockCode", Text(r("qStockCode")))) = "EQT").GroupBy(Function(r) Text(r("qStockCode")))
+            For Each stock In held
+                Dim holding As Double = stock.Sum(Function(r) Num(r("UnitFaceValue")))
+                Dim stockCode As String = stock.Key
+                Dim price As Double = Table("aaAAAPriceSdf").Select().Where(Function(r) Same(r("qStockCode"), stockCode)).OrderByDescending(Function(r) r("PriceDate")).Select(Function(r) Num(r("Price"))).FirstOrDefault()
+                Dim vetoError As String = ""
+                Dim weight As Double = If(nav = 0, 0, Math.Round(holding * price / nav * 100, 4))
+                result.Rows.Add(stockCode, Find("StockName", "aaAAASecuritySdf", "qStockCode", stockCode), Find("StockCurrency", "aaAAASecuritySdf", "qStockCode", stockCode), If(Veto(FundCode, stockCode, vetoError), "True", "False - " & vetoError), "",
+                                holding, weight, 1, weight, 0, 0, 0, price, 0, 0, 0, 0, 0, holding * price, holding * price, Calendar.BizDate(0, 0), Calendar.BizDate(0, 0))
+            Next
+            Return result
         End Function
 
         Public Function GetRTCHoldingSummary(ByVal ChkCmbStrategy As String, ByVal FundCode As String) As DsProEqtFo.GetRTCHoldingSummaryDataTable Implements IRadarStockService.GetRTCHoldingSummary
@@ -408,11 +504,24 @@ Namespace Services
         End Function
 
         Public Function GetSingleStockPriceSingleFund(ByVal StockCode As String, ByVal FundCode As String) As Decimal Implements IRadarStockService.GetSingleStockPriceSingleFund
-            Return 0
+            ' The stock's last price, as the fund's order list shows it.
+            Return CDec(Table("aaAAAPriceSdf").Select().Where(Function(r) Same(r("qStockCode"), StockCode)).OrderByDescending(Function(r) r("PriceDate")).Select(Function(r) Num(r("Price"))).FirstOrDefault())
         End Function
 
         Public Function GetStockDetails(ByVal Stock As String, ByVal BuySell As String) As DataTable Implements IRadarStockService.GetStockDetails
-            Return Listing("aaAAASecuritySdf", "qStockCode", KeyOrAll(Stock))
+            ' The security with its currency, last close (its latest price) and business date.
+            Dim result As DataTable = Listing("aaAAASecuritySdf", "qStockCode", KeyOrAll(Stock))
+            If Not result.Columns.Contains("Currency") Then result.Columns.Add("Currency", GetType(String))
+            If Not result.Columns.Contains("PriceClose") Then result.Columns.Add("PriceClose", GetType(Double))
+            If Not result.Columns.Contains("StockBizDate") Then result.Columns.Add("StockBizDate", GetType(Date))
+            For Each row As DataRow In result.Rows
+                Dim stockCode As String = Text(row("qStockCode"))
+                If IsDBNull(row("Currency")) AndAlso result.Columns.Contains("StockCurrency") Then row("Currency") = row("StockCurrency")
+                If IsDBNull(row("PriceClose")) Then row("PriceClose") = Table("aaAAAPriceSdf").Select().Where(Function(r) Same(r("qStockCode"), stockCode)).OrderByDescending(Function(r) r("PriceDate")).Select(Function(r) Num(r("Price"))).FirstOrDefault()
+                If IsDBNull(row("StockBizDate")) Then row("StockBizDate") = Calendar.BizDate(0, 0)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetSubPoolFundAllocationView(ByVal StockCode As String, ByVal BuySell As String) As DsProEqtFo.sp_PoolSubPoolAllocationDataTable Implements IRadarStockService.GetSubPoolFundAllocationView

@@ -7,7 +7,30 @@ Namespace Services
         Implements IRadarUTFService
 
         Public Function AddFeeAccrualToGrid(ByVal FundCode As String, ByVal FeeType As String, ByVal FeeCalcMethod As String, ByVal BaseValue As String, ByVal AssetClass As String, ByVal SettleCode As String, ByVal mmFormula As String, ByVal Fields As String, ByVal Cycle As String, ByVal Frequency As String, ByVal LeapYrMethod As String, ByVal Currency As String, ByVal Index As String) As DataTable Implements IRadarUTFService.AddFeeAccrualToGrid
-            Return Filtered(Table("AddFeeAccrualToGrid").Clone())
+            ' The fund's fee list (every fund's for "%%") with the entry put in, replacing a row of
+            ' the same fund, fee type, currency and base value; the list is stored only on save.
+            Dim result As New FendarenServiceRef.RS_SDFAccounting.dsSDFAccounting.BoAAAFeeAccrualSdfDataTable
+            Dim funds As String() = If(FundCode = "%%", Table("aaAAAFundSdf").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).ToArray(), {FundCode})
+            For Each fund As String In funds
+                Dim sCurrency As String = If(Currency = "%%", Find("FundCurrency", "aaAAAFundSdf", "qFundCode", fund), Currency)
+                Dim list = Filtered(New FendarenServiceRef.RS_SDFAccounting.dsSDFAccounting.BoAAAFeeAccrualSdfDataTable, "qFundCode", fund)
+                For Each row As DataRow In list.Select("qFeeType = '" & FeeType & "' AND qCurrencyCode = '" & sCurrency & "' AND BaseValue = '" & BaseValue & "'")
+                    list.Rows.Remove(row)
+                Next
+                Dim added As DataRow = list.NewRow()
+                Dim values As Object() = {"qFundCode", fund, "qFeeType", FeeType, "FeeCalcMethod", FeeCalcMethod, "BaseValue", BaseValue, "AssetClass", Replace(AssetClass, ",", "|"), "qSettleCode", SettleCode, "Formula", mmFormula,
+                                          "FormulaField", If(mmFormula = "", "", Fields), "CloseCycle", Cycle, "Frequency", Frequency, "LeapYearMethod", LeapYrMethod, "qCurrencyCode", sCurrency, "qIndexBenchmark", Index, "KeyInDate", Now}
+                For i As Integer = 0 To values.Length - 2 Step 2
+                    added(CStr(values(i))) = If(values(i + 1), "")
+                Next
+                list.Rows.Add(added)
+                result.Merge(list)
+            Next
+            result.AcceptChanges()
+            ' Sent as a plain table, as the contract names.
+            Dim plain As New DataTable(result.TableName)
+            plain.Merge(result)
+            Return plain
         End Function
 
         Public Function CancelFOUTFTrn(ByVal TrnIDList As String) As Boolean Implements IRadarUTFService.CancelFOUTFTrn
@@ -44,7 +67,7 @@ Namespace Services
         End Function
 
         Public Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProUTFFo.BoUTFProcessSequenceSdfDataTable Implements IRadarUTFService.GetAllProcessSequecebyRootScript
-            Return Filtered(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+            Return Filtered(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, "RootScript", ProcessTypeID)
         End Function
 
         Public Function GetAtiveCampaignCode(ByVal TradeDate As Date, ByVal FundAgentCode As String) As String Implements IRadarUTFService.GetAtiveCampaignCode
@@ -56,7 +79,7 @@ Namespace Services
         End Function
 
         Public Function GetCrCnSummaryByValueDate(ByVal StartDate As Date, ByVal EndDate As Date, ByVal UTFUniverse As String, ByVal StockCode As String, ByVal UTFProcessGrp As String) As DsProUTFFo.pGetCrCnSumbyValueDateDataTable Implements IRadarUTFService.GetCrCnSummaryByValueDate
-            Return Filtered(New DsProUTFFo.pGetCrCnSumbyValueDateDataTable, "qStockCode", StockCode)
+            Return FilteredBetween(New DsProUTFFo.pGetCrCnSumbyValueDateDataTable, "ValueDate", StartDate, EndDate, "qStockCode", StockCode, "qUTFProcessGrpID", UTFProcessGrp)
         End Function
 
         Public Function GetCurentUTFHolding(ByVal gccFundCode As String, ByVal StockCode As String) As Decimal Implements IRadarUTFService.GetCurentUTFHolding
@@ -170,11 +193,12 @@ Namespace Services
         End Sub
 
         Public Function GetNonSelectedScriptByRootScript(ByVal ProcessTypeID As String) As DsProUTFFo.BoUTFProcessSequenceSdfDataTable Implements IRadarUTFService.GetNonSelectedScriptByRootScript
-            Return Filtered(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+            Return RowsWhere(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, Function(row) Same(row("RootScript"), ProcessTypeID) AndAlso SequenceOf(row) = 0)
         End Function
 
+        ''' <summary>The scripts of the process type's sequence, in their order.</summary>
         Public Function GetProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProUTFFo.BoUTFProcessSequenceSdfDataTable Implements IRadarUTFService.GetProcessSequecebyRootScript
-            Return Filtered(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, "qProcessTypeID", ProcessTypeID)
+            Return RowsWhere(New DsProUTFFo.BoUTFProcessSequenceSdfDataTable, Function(row) Same(row("RootScript"), ProcessTypeID) AndAlso SequenceOf(row) > 0, "Sequence")
         End Function
 
         Public Function GetStockPriceView(ByVal ValueDate As Date, ByVal LastValueDate As Date, ByVal StockCodeI As String, ByVal FundHouse As String) As DsProUTFFo.sp_UTFGetStockPriceDataTable Implements IRadarUTFService.GetStockPriceView
@@ -221,8 +245,14 @@ Namespace Services
             Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable, "qTrnCode", Mode)
         End Function
 
+        ''' <summary>The orders of the account and fund ("%%" for all), as the columns of the order table and the names the view joins.</summary>
         Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarUTFService.GetUTFEntryView
-            Return Filtered(Table("FoUTFPositionTrn").Clone())
+            Dim view As New DataTable("FoUTFPositionTrn")
+            view.Merge(Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qFundCode", Acc, "qStockCode", FundCode))
+            For Each name As String In {"FundName", "StockName", "OriAccountCode"}
+                view.Columns.Add(name, GetType(String))
+            Next
+            Return view
         End Function
 
         Public Function GetUTFEvtDeclareIDLookUp(ByVal EvtDeclareID As String) As DsProUTFFo.aaUTFCorporateEventDataTable Implements IRadarUTFService.GetUTFEvtDeclareIDLookUp
@@ -230,19 +260,19 @@ Namespace Services
         End Function
 
         Public Function GetUTFFOListing(ByVal CPCode As String, ByVal AccType As String, ByVal TrnType As String, ByVal UploadedFlag As String) As DsProUTFFo.spUTFFoListingDataTable Implements IRadarUTFService.GetUTFFOListing
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFFoListingDataTable, "qCPCode", CPCode)
+            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFFoListingDataTable, "qCPCode", CPCode), "Uploaded", UploadedFlag)
         End Function
 
         Public Function GetUTFMatchingData(ByVal StockCode As String, ByVal arg1 As String, ByVal ValueDate As Date, ByVal TranMode As String, ByVal AccountType As String, ByVal arg5 As String, ByVal arg6 As Boolean, ByVal calcFinalPrice As String, ByVal CPCode As String, ByVal TrnCode As String, ByVal OrderID As String, ByVal MatchSwitchPair As Boolean, ByVal StockCode_UI As String, ByVal arg13 As Boolean, ByVal calcFinalPrice_UI As String, ByVal ValueDate_UI As Date) As DsProUTFFo.spUTFMatchingProcessDataTable Implements IRadarUTFService.GetUTFMatchingData
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qTrnCode", TrnCode)
+            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode)
         End Function
 
         Public Function GetUTFMatchingDataEdit(ByVal TrnCode As String, ByVal arg1 As String, ByVal CPCode As String, ByVal StockCode As String, ByVal arg4 As Integer, ByVal arg5 As Integer, ByVal OrderID As String) As DsProUTFFo.spUTFMatchingProcessEditDataTable Implements IRadarUTFService.GetUTFMatchingDataEdit
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessEditDataTable, "qTrnCode", TrnCode, "qCPCode", CPCode, "qStockCode", StockCode)
+            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessEditDataTable, "qCPCode", CPCode, "qStockCode", StockCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode)
         End Function
 
         Public Function GetUTFMatchingRetailData(ByVal StockCode As String, ByVal arg1 As Date, ByVal ValueDate As Date, ByVal TranMode As String, ByVal AccountType As String, ByVal arg5 As String, ByVal arg6 As Boolean, ByVal CalcRetailPrice As String, ByVal CPCode As String, ByVal TrnCode As String, ByVal OrderID As String, ByVal calcSumUnits As String, ByVal calcSumGrossProceed As String, ByVal calcSumUpfrontCharge As String, ByVal calcSumServiceFee As String, ByVal calcSumBankCharges As String, ByVal calcSumNetInvAmt As String, ByVal calcFinalPrice As String, ByVal CalcSumGSTAmount As String) As DsProUTFFo.spUTFMatchingProcessRetailDataTable Implements IRadarUTFService.GetUTFMatchingRetailData
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessRetailDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qTrnCode", TrnCode)
+            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessRetailDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode)
         End Function
 
         Public Function GetUTFOrderByFundHouseNTradeDt(ByVal TradeDate As Date, ByVal CPCode As String, ByVal BizDate As Date, ByVal StockCode As String, ByVal arg4 As Integer, ByVal FundCoID As String, ByVal arg6 As String, ByVal arg7 As String, ByVal UTFProcessGrpID As String) As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable Implements IRadarUTFService.GetUTFOrderByFundHouseNTradeDt
@@ -250,7 +280,7 @@ Namespace Services
         End Function
 
         Public Function GetUTFProcessGrpByID(ByVal UTFProcessGrp As String) As DsProUTFFo.BoUTFProcessGrpSdfDataTable Implements IRadarUTFService.GetUTFProcessGrpByID
-            Return Filtered(New DsProUTFFo.BoUTFProcessGrpSdfDataTable)
+            Return Filtered(New DsProUTFFo.BoUTFProcessGrpSdfDataTable, "qUTFProcessGrpID", UTFProcessGrp)
         End Function
 
         Public Function getUTFSecurity(ByVal StockCode As String) As DsProUTFFo.aaUTFSecurityPdfDataTable Implements IRadarUTFService.getUTFSecurity
@@ -308,18 +338,37 @@ Namespace Services
             Return True
         End Function
 
+        ''' <summary>As SaveUTFMatchingTrn, for the retail orders' transactions sent.</summary>
         Public Function SaveUTFMatchingRetailTrn(ByVal Saving_DT As DsProUTFFo.spUTFMatchingProcessRetailDataTable, ByVal CASH As String, ByVal ValueDate As Date, ByVal SettleDate As Date, ByVal SettleGroup As String, ByRef psMsg As String) As Boolean Implements IRadarUTFService.SaveUTFMatchingRetailTrn
-            Save(Saving_DT)
+            For Each row As DsProUTFFo.spUTFMatchingProcessRetailRow In Saving_DT.Rows
+                Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", row.qUTFTrnID, "Uploaded", "F", "TranUnit", row("TranUnit"), "TranPrice", row("TranPrice"), "GrossProceed", row("GrossProceed"), "NetInvAmt", row("NetInvAmt"), "SettleDate", SettleDate, "SettleGroup", SettleGroup)
+            Next
             psMsg = ""
             Return True
         End Function
 
+        ''' <summary>The orders' transactions sent are matched: their units, price and amounts as sent, the settle date and group given.</summary>
         Public Sub SaveUTFMatchingTrn(ByVal Data As DsProUTFFo.spUTFMatchingProcessDataTable, ByVal CASH As String, ByVal ValueDate As Date, ByVal SettleDate As Date, ByVal SettleGroup As String) Implements IRadarUTFService.SaveUTFMatchingTrn
-            Save(Data)
+            For Each row As DsProUTFFo.spUTFMatchingProcessRow In Data.Rows
+                Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", row.qUTFTrnID, "Uploaded", "F", "TranUnit", row("TranUnit"), "TranPrice", row("TranPrice"), "GrossProceed", row("GrossProceed"), "NetInvAmt", row("NetInvAmt"), "SettleDate", SettleDate, "SettleGroup", SettleGroup)
+            Next
         End Sub
 
+        ''' <summary>The rows whose column holds one of the codes given ("A|AA"; "%%" or nothing for all).</summary>
+        Private Shared Function OfCodes(Of T As DataTable)(ByVal result As T, ByVal column As String, ByVal codes As String) As T
+            If String.IsNullOrEmpty(codes) OrElse codes.Contains("%") Then Return result
+            Dim wanted As String() = codes.Split("|"c)
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not wanted.Contains(Convert.ToString(row(column)).Trim()) Then result.Rows.Remove(row)
+            Next
+            Return result
+        End Function
+
+        ''' <summary>The matched transactions sent take their units, price and amounts as edited, the settle date and group given.</summary>
         Public Sub SaveUTFMatchingTrnEdit(ByVal Selected As DsProUTFFo.spUTFMatchingProcessEditDataTable, ByVal CASH As String, ByVal ValueDate As Date, ByVal SettleDate As Date, ByVal SettleGroup As String) Implements IRadarUTFService.SaveUTFMatchingTrnEdit
-            Save(Selected)
+            For Each row As DsProUTFFo.spUTFMatchingProcessEditRow In Selected.Rows
+                Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", row.qUTFTrnID, "TranUnit", row("TranUnit"), "TranPrice", row("TranPrice"), "GrossProceed", row("GrossProceed"), "NetInvAmt", row("NetInvAmt"), "SettleDate", SettleDate, "SettleGroup", SettleGroup)
+            Next
         End Sub
 
         Public Sub SaveUTFSwitchTrn(ByVal DTFundSwitch As DataTable) Implements IRadarUTFService.SaveUTFSwitchTrn
@@ -385,9 +434,22 @@ Namespace Services
             Return True
         End Function
 
+        ''' <summary>The scripts sent become the process type's sequence, in the order sent; its other scripts leave it.</summary>
         Public Function UpdateProcessSequenceSdf(ByVal DTS As DsProUTFFo.BoUTFProcessSequenceSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements IRadarUTFService.UpdateProcessSequenceSdf
-            Save(DTS)
+            Dim store As DataTable = Table("BoUTFProcessSequenceSdf")
+            SyncLock store
+                For Each row As DataRow In store.Rows
+                    If row.RowState = DataRowState.Deleted OrElse Not Same(row("RootScript"), ProcessTypeID) Then Continue For
+                    Dim sent As DataRow = DTS.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qScriptID"), row("qScriptID")))
+                    row("Sequence") = If(sent Is Nothing, 0, sent("Sequence"))
+                Next
+            End SyncLock
             Return True
+        End Function
+
+        Private Shared Function SequenceOf(ByVal row As DataRow) As Integer
+            If IsDBNull(row("Sequence")) OrElse Convert.ToString(row("Sequence")) = "" Then Return 0
+            Return Convert.ToInt32(row("Sequence"))
         End Function
 
         Public Sub UpdateRSPSdf(ByVal DTRSPList As DsProUTFFo.aaUTFRSPSdfDataTable) Implements IRadarUTFService.UpdateRSPSdf
@@ -399,7 +461,9 @@ Namespace Services
             Return ""
         End Function
 
+        ''' <summary>The group moves on to the new process date, its sequence starting again at the one given.</summary>
         Public Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal arg1 As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date) Implements IRadarUTFService.UpdateUTFProcessGrpData
+            Upsert("BoUTFProcessGrpSdf", 1, "qUTFProcessGrpID", UTFProcessGrp, "ProcessDate", bizdate, "CurSeq", arg1)
         End Sub
 
         Public Function UploadCRCNToOP(ByVal DT As DsProUTFFo.pGetCrCnSumbyValueDateDataTable, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UploadCRCNToOP

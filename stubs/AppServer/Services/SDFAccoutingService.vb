@@ -113,7 +113,14 @@ Namespace Services
         End Sub
 
         Public Sub UpdateFeeAccrualList(ByVal DTFee As dsSDFAccounting.BoAAAFeeAccrualSdfDataTable) Implements ISDFAccoutingService.UpdateFeeAccrualList
-            Save(DTFee)
+            ' The list sent is each of its funds' whole fee list: the funds' stored rows give way to it.
+            Dim list As New dsSDFAccounting.BoAAAFeeAccrualSdfDataTable
+            For Each row As DataRow In DTFee.Rows
+                Dim version As DataRowVersion = If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
+                Delete("BoAAAFeeAccrualSdf", "qFundCode", row("qFundCode", version))
+                If row.RowState <> DataRowState.Deleted Then list.Rows.Add(row.ItemArray)
+            Next
+            Save(list)
         End Sub
 
         Public Sub UpdateGLAssetFinGrpSdf(ByVal DTGL As dsSDFAccounting.BoAAAGLAssetFinGrpSdfDataTable) Implements ISDFAccoutingService.UpdateGLAssetFinGrpSdf

@@ -39,7 +39,7 @@ Namespace Services
         End Function
 
         Public Function GetBndSecurityWithBndType(ByVal Stock As String) As dsSDFBond.pvaaBndSecurityWithBndTypePdfDataTable Implements ISDFBondService.GetBndSecurityWithBndType
-            Return FilteredFrom("aaBndSecurityPdf", New dsSDFBond.pvaaBndSecurityWithBndTypePdfDataTable)
+            Return FilteredFrom("aaBndSecurityPdf", New dsSDFBond.pvaaBndSecurityWithBndTypePdfDataTable, "qStockCode", Stock)
         End Function
 
         Public Function GetLatestDateRatingByStockCodeNAgency(ByVal StockCode As String, ByVal Agency As String) As dsSDFBond.aaBNDSecurityRatingPDFDataTable Implements ISDFBondService.GetLatestDateRatingByStockCodeNAgency

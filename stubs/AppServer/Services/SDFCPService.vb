@@ -238,15 +238,15 @@ Namespace Services
         End Function
 
         Public Function GetCounterPartyByCTM() As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "CommunicationMethod", "CTM")
         End Function
 
         Public Function GetCounterPartyByCTM_Cycle_HistoryDate(ByVal LocalForeign As Integer, ByVal DtTradeDate As Date) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM_Cycle_HistoryDate
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "CommunicationMethod", "CTM")
         End Function
 
         Public Function GetCounterPartyByCTM_Cycle_TradeDate(ByVal LocalForeign As Integer, ByVal DtTradeDate As Date) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM_Cycle_TradeDate
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "CommunicationMethod", "CTM")
         End Function
 
         Public Function GetCounterPartyByPHM() As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByPHM
@@ -319,7 +319,14 @@ Namespace Services
         End Function
 
         Public Function GetPaymentView(ByVal rgMode As Integer, ByVal CPCode As String, ByVal ProductID As String, ByVal deStartDate As Date, ByVal deEndDate As Date) As DsProAgyBo.sp_GetPaymentViewDataTable Implements ISDFCPService.GetPaymentView
-            Return Filtered(New DsProAgyBo.sp_GetPaymentViewDataTable, "qCPCode", CPCode)
+            ' The payments of the code given (%% for all) not yet put in a batch.
+            Dim batched As List(Of String) = Table("BoAAAPaymentSettlementTrn").Select().Where(Function(r) r.Table.Columns.Contains("qTranID")).Select(Function(r) Text(r("qTranID"))).ToList()
+            Dim result As DsProAgyBo.sp_GetPaymentViewDataTable = Filtered(New DsProAgyBo.sp_GetPaymentViewDataTable, "qCPCode", CPCode)
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If batched.Contains(Text(row("qTranID"))) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         ''' <summary>The scripts of the process type's sequence, in their order.</summary>
@@ -482,7 +489,10 @@ Namespace Services
         End Sub
 
         Public Function UploadAgentPaymentFileBatch(ByVal BatchID As String, ByVal PaymentUpload As DataTable) As Boolean Implements ISDFCPService.UploadAgentPaymentFileBatch
-            Save(PaymentUpload)
+            ' The payments ticked go into the batch, as its settlement rows.
+            For Each row As DataRow In PaymentUpload.Select("[Select] = True")
+                Store.Insert("BoAAAPaymentSettlementTrn", "qBatchID", BatchID, "qTranID", row("qTranID"), "qCode", row("qCode"), "Amount", row("Amount"), "PayDate", row("PayDate"), "PaymentType", row("PaymentType"), "Status", "F")
+            Next
             Return True
         End Function
 

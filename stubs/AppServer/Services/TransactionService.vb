@@ -174,11 +174,12 @@ Namespace Services
         End Function
 
         Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal arg4 As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "TradeDate", TradeDate)
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "TradeDate", TradeDate, "qTrnCode", arg4)
         End Function
 
         Public Function GetTransactionDataByPurchaseDate_ContraTrade(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal PurchaseDate As Date, ByVal TradeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByPurchaseDate_ContraTrade
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "TradeDate", TradeDate)
+            ' The purchases (SP) of the fund, stock and broker traded from the purchase date up to the sale's trade date.
+            Return FilteredBetween(New DsProGenBo.BoAAAPositionTrnDataTable, "TradeDate", PurchaseDate, TradeDate, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "qTrnCode", "SP")
         End Function
 
         Public Function GetTransactionView(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal arg6 As String, ByVal arg7 As String, ByVal arg8 As String, ByVal arg9 As Integer, ByVal Query As String) As DataTable Implements ITransactionService.GetTransactionView
@@ -190,7 +191,7 @@ Namespace Services
         End Function
 
         Public Function GetUnsettleSBLTrn(ByVal SettleDate As Date) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements ITransactionService.GetUnsettleSBLTrn
-            Return ListRows(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable)
+            Return ListRows(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", "SBL")
         End Function
 
         Public Function GetXenosSchedulerExceptionCount() As Double Implements ITransactionService.GetXenosSchedulerExceptionCount
@@ -198,6 +199,17 @@ Namespace Services
         End Function
 
         Public Function ImportFromProgramInvestorTranUploadFile(ByVal dataTable As DataTable, ByVal StockCodeMarket As String, ByVal StockCodeUT As String, ByVal StockCodePM As String, ByVal StockCodePI As String, ByVal TradeDate As Date, ByVal SettleDatePI As Date, ByVal BuySell As String, ByVal PoolPrice As Double, ByVal PoolUnit As Double, ByVal PoolNP As Double, ByVal PoolSD As Double, ByVal PoolCF As Double, ByVal PoolBF As Double, ByVal PoolST As Double, ByVal PoolGP As Double, ByVal FundCodePool As String, ByVal Broker As String) As Boolean Implements ITransactionService.ImportFromProgramInvestorTranUploadFile
+            ' Each client row becomes a transaction of the client's portfolio in the PI stock, under the local codes
+            ' the external ones map to; a code that maps to nothing fails the whole upload.
+            Dim stockCode As String = LocalCode("FoCTMMapStockPdf", "qExtCode", "qLocalCode", StockCodePI)
+            Dim fundCodes As List(Of String) = dataTable.Rows.Cast(Of DataRow).Select(Function(r) LocalCode("FoCTMMapFundPdf", "qExtCode", "qLocalCode", Text(r("Portfolio Code")))).ToList()
+            If stockCode = "N/A" OrElse fundCodes.Contains("N/A") Then Return False
+            For i As Integer = 0 To dataTable.Rows.Count - 1
+                Dim client As DataRow = dataTable.Rows(i)
+                Store.Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("PIT"), "qTrnCode", BuySell, "qFundCode", fundCodes(i), "qStockCode", stockCode, "qCPCode", Broker,
+                             "UnitFaceValue", client("No Of Share"), "TranPrice", client("Tran Price"), "SCNetProceed", client("Net Investment Amount"),
+                             "TradeDate", TradeDate, "SettleDate", SettleDatePI, "Remarks", "PI " & FundCodePool)
+            Next
             Return True
         End Function
 
@@ -252,6 +264,9 @@ Namespace Services
         End Function
 
         Public Sub UpdateEqtTransaction(ByVal Empty As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String) Implements ITransactionService.UpdateEqtTransaction
+            ' One equity transaction of the fund in the stock: a position transaction of its own number.
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("EQT"), "qTrnCode", arg1, "qFundCode", qFundCode, "qStockCode", qStockCode, "TradeDate", ImpairDate, "ExchgRate", calcExchgRate, "UnitFaceValue", UnitFaceValue, "Proceed", calcRealisedGnL,
+                   "SettlementDate", AccDate, "Remarks", MemoEditRemarks, "KeyInBy", U_ID, "KeyInDate", Now, "AccDate", AccDate2, "RealisedGain", Gain, "TaxFreeIncome", TaxFreeIncome2, "Expenses", Expenses, "HoldBasis", lngHoldBasis, "qRefStockCode", Stock, "qMasterID", qMasterID)
         End Sub
 
         Public Sub UpdateFoAAATransactionTrn(ByVal DT As DsProGenFo.FoAAATransactionTrnDataTable) Implements ITransactionService.UpdateFoAAATransactionTrn
@@ -263,6 +278,11 @@ Namespace Services
         End Sub
 
         Public Sub UpdateSBLBillingStatus(ByVal arg0 As Integer, ByVal qStockCode As String, ByVal qCPCode As String, ByVal AccDate As Date, ByVal qMasterID As String) Implements ITransactionService.UpdateSBLBillingStatus
+            ' The billing status (its flag, 2 when billed) of the lent stock's generated billing.
+            For Each row As DataRow In Table("v_BoAAAPositionTrnXtra").Select().Where(Function(r) Same(r("qStockCode"), qStockCode) AndAlso Same(r("qCPCode"), qCPCode) AndAlso Same(r("qMasterID"), qMasterID))
+                row("CshRollOverFlag") = arg0
+            Next
+            Table("v_BoAAAPositionTrnXtra").AcceptChanges()
         End Sub
 
         Public Sub UpdateServiceView(ByVal ServiceViewDt As DsProGenBo.aaServiceViewDataTable) Implements ITransactionService.UpdateServiceView

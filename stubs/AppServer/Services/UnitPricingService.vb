@@ -108,7 +108,15 @@ Namespace Services
         End Function
 
         Public Function GetSettlementTrnByFundNDate(ByVal qFundCode As String, ByVal SettleDate As String, ByVal SelectType As Integer) As DsProGenUp.spChangeSettlementDateDataTable Implements IUnitPricingService.GetSettlementTrnByFundNDate
-            Return WideFrom("BoAAAUPricingInputTrn", New DsProGenUp.spChangeSettlementDateDataTable, "qFundCode", AllOr(qFundCode), "SettleDate", If(IsDate(SettleDate), CDate(SettleDate).Date, Nothing))
+            ' The settlements of the fund(s): unsettled ones (SelectType 0) traded on or after the date,
+            ' settled ones (1) paid on or after it.
+            Dim fromDate As Date = If(IsDate(SettleDate), CDate(SettleDate).Date, Date.MinValue)
+            Dim result As DsProGenUp.spChangeSettlementDateDataTable = WideRows(New DsProGenUp.spChangeSettlementDateDataTable, "qFundCode", AllOr(qFundCode), "SettFlag", SelectType)
+            For Each row As DataRow In result.Select()
+                If IsDBNull(row(If(SelectType = 1, "PayDate", "TradeDate"))) OrElse CDate(ToType(row(If(SelectType = 1, "PayDate", "TradeDate")), GetType(Date))).Date < fromDate Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub GetSpecialRebateCalculator(ByVal qFundCode As String, ByVal ValDate As String, ByVal Ovr As String, ByRef FeeRebateAccrFC As Double, ByRef FeeRebateAccrSC As Double, ByRef TodayRebateFC As Double, ByRef TodayRebateSC As Double, ByRef MngFeeRebateCFFC As Double, ByRef MngFeeRebateCFSC As Double, ByRef TExchgRate As Double, ByRef LExchgRate As Double) Implements IUnitPricingService.GetSpecialRebateCalculator
@@ -219,7 +227,8 @@ Namespace Services
 
         Public Function UPChangeSettleDate(ByVal dt As DsProGenUp.spChangeSettlementDateDataTable, ByVal Settled As Boolean, ByVal Checked As Boolean, ByVal SettleDate As Date) As Boolean Implements IUnitPricingService.UPChangeSettleDate
             For Each row As DsProGenUp.spChangeSettlementDateRow In dt
-                If Not dt.Columns.Contains("Select") OrElse row("Select") IsNot DBNull.Value AndAlso CBool(row("Select")) Then Upsert("BoAAAUPricingInputTrn", 3, "qFundCode", row.qFundCode, "qValDate", row.qValDate, "SettleDate", row.SettleDate, "SettleDate", SettleDate.Date)
+                ' A ticked row's settlement gets the one bulk date, or the date typed in its row.
+                If Not dt.Columns.Contains("Select") OrElse row("Select") IsNot DBNull.Value AndAlso CBool(row("Select")) Then Upsert("spChangeSettlementDate", 1, "SettleID", row("SettleID"), "PayDate", If(Checked, SettleDate.Date, row("PayDate")))
             Next
             Return True
         End Function

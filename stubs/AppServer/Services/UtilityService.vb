@@ -204,7 +204,8 @@ Namespace Services
         End Function
 
         Public Function GetBoAAAPositionMstHstByFundGrpDate(ByVal CmbFundGrp As String, ByVal DtDate As Date) As DsProGenFo.BoAAAPositionMstHst_OverviewDataTable Implements IUtilityService.GetBoAAAPositionMstHstByFundGrpDate
-            Return Rows(New DsProGenFo.BoAAAPositionMstHst_OverviewDataTable)
+            ' The positions held on that day by the funds of the group.
+            Return RowsWhere(New DsProGenFo.BoAAAPositionMstHst_OverviewDataTable, Function(row) InRange(row, "PositionDate", DtDate, DtDate) AndAlso Table("aaAAAFundGrpAssignSdf").Rows.Cast(Of DataRow).Any(Function(g) g.RowState <> DataRowState.Deleted AndAlso Same(g("qFundGrpCode"), CmbFundGrp) AndAlso Same(g("qFundCode"), row("qFundCode"))))
         End Function
 
         Public Function StockViewDropdownList(ByVal m_sProductType As String, ByVal strKeyLike As String, ByVal GetBoBizDate As Date) As dsSDFCommon.StockViewDropListDataTable Implements IUtilityService.StockViewDropdownList

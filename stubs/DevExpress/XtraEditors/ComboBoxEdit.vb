@@ -108,11 +108,10 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ' The editor's value, whether or not Items holds it.
         Public Property SelectedItem As Object
             Get
-                Dim i As Integer = SelectedIndex
-                If i < 0 Then Return Nothing
-                Return Properties.Items(i)
+                Return EditValue
             End Get
             Set(value As Object)
                 EditValue = value

@@ -30,6 +30,16 @@ Namespace DevExpress.XtraEditors
 
         Public Event SelectedIndexChanged As EventHandler
 
+        ' The text of a radio group is the value of the item picked, as its callers compare it ("L", "REPO").
+        Public Overrides Property Text As String
+            Get
+                Return If(EditValue Is Nothing OrElse IsDBNull(EditValue), "", EditValue.ToString())
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         Private ReadOnly Property Panel As TableLayoutPanel
             Get
                 Return TryCast(m_inner, TableLayoutPanel)

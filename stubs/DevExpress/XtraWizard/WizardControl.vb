@@ -20,6 +20,8 @@ Namespace DevExpress.XtraWizard
 
         Public Sub New()
             Pages = New WizardPageCollection(Me)
+            ' The wizard fills its parent whatever its Dock is set to.
+            Dock = DockStyle.Fill
             m_Title.Dock = DockStyle.Top
             m_Title.Height = 22
             m_Title.Font = New Font(Font, FontStyle.Bold)

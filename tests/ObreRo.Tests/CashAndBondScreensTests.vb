@@ -1,0 +1,383 @@
+' The cash and bond screens of the ribbon (cash deal, currency transfer, capital transaction, placement
+' and bond batch uploads, bond order, early maturity, confirmation letter, AML TOMS upload), each
+' created as its ribbon handler creates it, against the application server stand-in.
+Imports ClosedXML.Excel
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+
+Public Class CashAndBondScreensTests
+
+    Private Shared Function StoreRows(ByVal table As String) As DataRow()
+        Return AppServer.Store.Table(table).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).ToArray()
+    End Function
+
+    ' PORTFOLIO > Bond Batch Upload: the template it generates holds one sample trade whose fund "A"
+    ' is refused at import; filled with a purchase and a sale of a real bond, both are imported with
+    ' the sign of their trade, uploaded to the server, and the grid then lists the exceptions.
+    <Fact>
+    Public Sub BondBatchUploadRefusesTheTemplateFundAndUploadsSignedTrades()
+        Dim template As String = "/tmp/s5a-bondtemplate-" & Guid.NewGuid().ToString("N") & ".xlsx"
+        Dim filled As String = template.Replace("template", "filled")
+        Dim ref As String = "S5A" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        SignIn()
+        Dim uc As New ObreRo.UCRPBondBatchUpload
+        Dim imported As List(Of String) = Nothing, afterUpload As List(Of String) = Nothing, refused As String() = Nothing
+        OpenTab(uc, "Bond Transaction Upload", Sub()
+                                                   ChooseFile(template)
+                                                   Press(uc, "btnGenerateFile")
+                                                   ChooseFile(template)
+                                                   Press(uc, "btnBatchUpload")
+                                                   refused = Messages.ToArray()
+                                                   Using book As New XLWorkbook(template)
+                                                       Dim sheet = book.Worksheet(1)
+                                                       sheet.Cell("A2").Value = "FUND01"
+                                                       sheet.Cell("B2").Value = "MGS2030"
+                                                       sheet.Cell("T2").Value = ref & "-1"
+                                                       sheet.Row(2).CopyTo(sheet.Row(3))
+                                                       sheet.Cell("C3").Value = "bs"
+                                                       sheet.Cell("K3").Value = 400000
+                                                       sheet.Cell("N3").Value = 401000
+                                                       sheet.Cell("O3").Value = 401500
+                                                       sheet.Cell("T3").Value = ref & "-2"
+                                                       sheet.Cell("U3").Value = 2
+                                                       book.SaveAs(filled)
+                                                   End Using
+                                                   ChooseFile(filled)
+                                                   Press(uc, "btnBatchUpload")
+                                                   Dim grid = Find(Of GridControl)(uc, "gcBatchBondUpload")
+                                                   imported = ListedIn(grid, "qTrnCode")
+                                                   Press(uc, "btnUpload")
+                                                   afterUpload = ListedIn(grid, "qUniqueRef")
+                                               End Sub)
+        Assert.Contains("Your File is successfully saved " & template, refused)
+        Assert.Contains("Invalid Fund Code at Row 2 - A", refused)
+        Assert.Equal({"BP", "BS"}, imported)
+        Dim sent = StoreRows("FOBondUpload").Where(Function(r) Convert.ToString(r("qUniqueRef")).StartsWith(ref)).OrderBy(Function(r) Convert.ToString(r("qUniqueRef"))).ToArray()
+        Assert.Equal(2, sent.Length)
+        Assert.Equal({1000000.0, -1000000.0}, {CDbl(sent(0)("UnitFaceValue")), CDbl(sent(0)("GrossProceed"))})
+        Assert.Equal({-400000.0, 401000.0, 401500.0}, {CDbl(sent(1)("UnitFaceValue")), CDbl(sent(1)("GrossProceed")), CDbl(sent(1)("NetProceed"))})
+        Assert.Equal("MGS2030", Convert.ToString(sent(1)("qStockCode")))
+        Assert.Contains("XTR8001", afterUpload)
+        IO.File.Delete(template)
+        IO.File.Delete(filled)
+    End Sub
+
+    ' BOND / PRIVATE BANKING > Bond Confirmation Letter: with no layout file in the company's report
+    ' folder the screen says so and stays empty; with it there, the viewer shows the confirmation
+    ' letter for the company and the signed-in user.
+    <Fact>
+    Public Sub BondConfirmationLetterShowsTheLetterOnlyWhenItsLayoutIsThere()
+        SignIn()
+        ' joined as the screen joins them, by plain concatenation
+        Dim layout As String = FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & "CrBndConfirmation.rpt"
+        If IO.File.Exists(layout) Then IO.File.Delete(layout)
+        Dim missing As New ObreRo.UCRBConfirmationLetter
+        Dim viewersWithout As Integer = -1
+        OpenTab(missing, "Bond Confirmation Letter", Sub() viewersWithout = AllControls(missing).Count(Function(c) c.Name = "CrystalReportViewer"))
+        Assert.Single(Messages)
+        Assert.Contains("does not exist", Messages(0))
+        Assert.EndsWith("CrBndConfirmation.rpt", Messages(0))
+        Assert.Equal(0, viewersWithout)
+
+        If IO.Path.GetDirectoryName(layout) <> "" Then IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(layout))
+        IO.File.WriteAllText(layout, "")
+        Dim shown As New ObreRo.UCRBConfirmationLetter
+        Dim source As Object = Nothing
+        OpenTab(shown, "Bond Confirmation Letter", Sub() source = CType(AllControls(shown).First(Function(c) c.Name = "CrystalReportViewer"), Object).ReportSource)
+        IO.File.Delete(layout)
+        Assert.Empty(Messages)
+        Assert.EndsWith("CrBndConfirmation", CStr(source.Name))
+        Assert.Equal(ObreRo.MdlGlobalVariable.g_CurrentCompanyID, CStr(source.ParameterFields.Item(0).CurrentValues.ToString()))
+        Assert.Equal("admin", CStr(source.ParameterFields.Item(1).CurrentValues.ToString()))
+    End Sub
+
+    ' PORTFOLIO > Cash Deal Entry: the screen opens clean; Save with the fields empty asks nothing and
+    ' saves nothing; a back-dated placement works out its interest (1,000,000 at 3.65% for 30 days of
+    ' a 365-day year) and, answered Yes, reaches the server with it and the screen is cleared.
+    <Fact>
+    Public Sub CashDealEntryWorksOutTheInterestOfABackDatedPlacementAndSavesIt()
+        SignIn()
+        Dim uc As New ObreRo.UCRCBoCashDealEntry
+        Dim remark As String = "S5A placement " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim onOpen As String() = Nothing, afterEmptySave As String() = Nothing, interest As String = Nothing, amountAfter As String = Nothing
+        OpenTab(uc, "Placement Entry", Sub()
+                                           onOpen = Messages.ToArray()
+                                           Press(uc, "btnSave")
+                                           afterEmptySave = Messages.ToArray()
+                                           Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND01")
+                                           Find(Of ComboBoxEdit)(uc, "CmdTranCode").SelectedIndex = 0
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbFI").SetMyValue("CPP5")
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbMMType").SetMyValue("FDP")
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSettCur").SetMyValue("MYR")
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSourceBankAcc").SetMyValue("S5A-ACC-01")
+                                           Find(Of DateEdit)(uc, "dtTradeDate").DateTime = bizDate.AddDays(-30)
+                                           Find(Of DateEdit)(uc, "dtMaturityDate").DateTime = bizDate
+                                           Find(Of CalcEdit)(uc, "calcIntRate").EditValue = 3.65D
+                                           Find(Of TextEdit)(uc, "txtAmount").Text = "1000000"
+                                           Find(Of RichTextBox)(uc, "rtbRemarks").Text = remark
+                                           interest = Find(Of TextEdit)(uc, "txtInterestReceived").Text
+                                           Answers.Enqueue(DialogResult.Yes)
+                                           Press(uc, "btnSave")
+                                           amountAfter = Find(Of TextEdit)(uc, "txtAmount").Text
+                                       End Sub)
+        Assert.Empty(onOpen)
+        Assert.Empty(afterEmptySave)
+        Assert.Equal(3000D, CDec(interest))
+        Assert.Contains(ObreRo.MainMdl.MYLanguage.Str_RecordSaved, Messages)
+        Assert.Equal("", amountAfter)
+        Dim saved = StoreRows("BoCshEventTrn").Single(Function(r) Convert.ToString(r("Remarks")) = remark)
+        Assert.Equal({"FUND01", "FDP*MYR*CPP5", "CPP5", "S5A-ACC-01"}, {saved("qFundCode"), saved("qStockCode"), saved("qCPCode"), saved("qBankAccNo")}.Select(Function(v) Convert.ToString(v)).ToArray())
+        Assert.Equal(1000000D, CDec(saved("UnitFaceValue")))
+        Assert.Equal(3000D, CDec(saved("Interest")))
+        Assert.Equal(0.0365D, CDec(saved("TranYTM")))
+    End Sub
+
+    ' The sheet TOMSUpload of an .xls file with its cells changed: {column letter, row number, value}.
+    Private Shared Sub FillTomsSheet(ByVal source As String, ByVal target As String, ByVal ParamArray cells()() As Object)
+        Dim book As NPOI.HSSF.UserModel.HSSFWorkbook
+        Using input As New IO.FileStream(source, IO.FileMode.Open, IO.FileAccess.Read)
+            book = New NPOI.HSSF.UserModel.HSSFWorkbook(input)
+        End Using
+        Dim sheet = book.GetSheet("TOMSUpload")
+        For Each cell In cells
+            Dim row = If(sheet.GetRow(CInt(cell(1)) - 1), sheet.CreateRow(CInt(cell(1)) - 1))
+            Dim target_ = If(row.GetCell(Asc(CStr(cell(0))) - Asc("A")), row.CreateCell(Asc(CStr(cell(0))) - Asc("A")))
+            If TypeOf cell(2) Is String Then target_.SetCellValue(CStr(cell(2))) Else target_.SetCellValue(CDbl(cell(2)))
+        Next
+        Using output As New IO.FileStream(target, IO.FileMode.Create)
+            book.Write(output)
+        End Using
+    End Sub
+
+    ' COMPLIANCE > AML TOMS Upload: the template it generates is refused as it stands (its sample row
+    ' holds zeros where values are required); a file whose second trade names an unknown security
+    ' is listed with the server's message and not uploaded; once corrected, both trades are
+    ' uploaded, codes upper-cased, keyed in by the signed-in user.
+    <Fact>
+    Public Sub AmlTomsUploadRefusesEmptyValuesAndUnknownSecuritiesAndUploadsTheRest()
+        Dim template As String = "/tmp/s5a-toms-" & Guid.NewGuid().ToString("N") & ".xls"
+        Dim filled As String = template.Replace(".xls", "-filled.xls")
+        Dim fixedFile As String = template.Replace(".xls", "-fixed.xls")
+        Dim tran As String = "S5AT" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        SignIn()
+        Dim uc As New ObreRo.UcRAAMLTOMSUpload
+        Dim atTemplate As String() = Nothing, listed As List(Of String) = Nothing, atBad As String() = Nothing
+        OpenTab(uc, "AML TOMS Upload", Sub()
+                                           Dim grid = Find(Of GridControl)(uc, "gcPlacement")
+                                           ChooseFile(template)
+                                           Press(uc, "btnGenerateFile")
+                                           ChooseFile(template)
+                                           Press(uc, "btnBatchUpload")
+                                           Assert.Null(grid.DataSource)
+                                           atTemplate = Messages.ToArray()
+                                           Dim trade As Object()() = {New Object() {"B", 2, tran.ToLower() & "-1  "}, New Object() {"C", 2, "acc01"}, New Object() {"D", 2, 3.0}, New Object() {"E", 2, "cl001"},
+                                                                      New Object() {"F", 2, "1155"}, New Object() {"G", 2, "buy"}, New Object() {"H", 2, 1000.0}, New Object() {"I", 2, 5000.0}, New Object() {"K", 2, 4990.125}, New Object() {"O", 2, "MY"},
+                                                                      New Object() {"A", 3, Now.ToString("yyyy-MM-dd")}, New Object() {"B", 3, tran & "-2"}, New Object() {"C", 3, "ACC02"}, New Object() {"D", 3, 1.0}, New Object() {"E", 3, "CL002"},
+                                                                      New Object() {"F", 3, "NOPE9"}, New Object() {"G", 3, "SELL"}, New Object() {"H", 3, 200.0}, New Object() {"I", 3, 800.0}, New Object() {"J", 3, 0.0}, New Object() {"K", 3, 800.0}, New Object() {"L", 3, 0.0},
+                                                                      New Object() {"M", 3, "TT"}, New Object() {"N", 3, 0.0}, New Object() {"O", 3, "SG"}, New Object() {"P", 3, "I"}, New Object() {"Q", 3, "EQ"}, New Object() {"R", 3, "Tan"}}
+                                           FillTomsSheet(template, filled, trade)
+                                           Messages.Clear()
+                                           ChooseFile(filled)
+                                           Press(uc, "btnBatchUpload")
+                                           Press(uc, "btnUpload")
+                                           atBad = Messages.ToArray()
+                                           Assert.DoesNotContain(StoreRows("BONonOmnibus"), Function(r) r.Table.Columns.Contains("tranid") AndAlso Convert.ToString(r("tranid")).StartsWith(tran))
+                                           FillTomsSheet(filled, fixedFile, New Object() {"F", 3, "5347"})
+                                           Messages.Clear()
+                                           ChooseFile(fixedFile)
+                                           Press(uc, "btnBatchUpload")
+                                           listed = ListedIn(grid, "tranid")
+                                           Press(uc, "btnUpload")
+                                       End Sub)
+        Assert.Contains("Your File Is successfully saved " & template, atTemplate)
+        Assert.Contains(atTemplate, Function(m) m.StartsWith("Column A-O: Empty value found at Row 2."))
+        Assert.Contains("securitycode NOPE9 not found", atBad)
+        Assert.Equal({tran & "-1", tran & "-2"}, listed)
+        Assert.Contains("TOMS Upload Done.", Messages)
+        Dim sent = StoreRows("BONonOmnibus").Where(Function(r) Convert.ToString(r("tranid")).StartsWith(tran)).OrderBy(Function(r) Convert.ToString(r("tranid"))).ToArray()
+        Assert.Equal(2, sent.Length)
+        Assert.Equal({"ACC01", "CL001", "BUY", "admin"}, {"accountcode", "principalclientcode", "transactioncode", "keyinby"}.Select(Function(c) Convert.ToString(sent(0)(c))).ToArray())
+        Assert.Equal(4990.13, CDbl(sent(0)("netvalue")))
+        Assert.Equal("5347", Convert.ToString(sent(1)("securitycode")))
+        For Each f In {template, filled, fixedFile}
+            IO.File.Delete(f)
+        Next
+    End Sub
+
+    ' PORTFOLIO > Bond Early Redemption: a fund without holdings of the bond finds nothing; the
+    ' holding found, ticked, with 200,000 redeemed at 98.5 gives a net proceed of 197,000.00 against a
+    ' prorated cost of 198,000.00 (a loss of 1,000.00) and 800,000 left; answered Yes it is saved.
+    <Fact>
+    Public Sub BondEarlyMaturityWorksOutTheRedemptionOfTheTickedHoldingAndSavesIt()
+        SignIn()
+        Dim uc As New ObreRo.UcRPBNDEarlyMaturity
+        Dim voucher As String = "S5AV" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim noneFound As String() = Nothing, netProceed As String = Nothing, gains As String = Nothing, cost As String = Nothing, left As List(Of String) = Nothing
+        OpenTab(uc, "Bond Early Maturity", Sub()
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND04")
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").SetMyValue("GII2035")
+                                               Press(uc, "btnSearch")
+                                               noneFound = Messages.ToArray()
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
+                                               Press(uc, "btnSearch")
+                                               Dim before = Find(Of GridControl)(uc, "gcHolBefore")
+                                               Assert.Equal({"S5AMST01"}, ListedIn(before, "qMasterID"))
+                                               CType(before.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Select", True)
+                                               Find(Of TextEdit)(uc, "txtUnit").Text = "200000"
+                                               Find(Of TextEdit)(uc, "txtPrice").Text = "98.5"
+                                               netProceed = Find(Of TextEdit)(uc, "txtSCNetProceed").Text
+                                               gains = Find(Of TextEdit)(uc, "txtGains").Text
+                                               cost = Find(Of TextEdit)(uc, "txtCost").Text
+                                               left = ListedIn(Find(Of GridControl)(uc, "gcHolAfter"), "UnitFaceValue")
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCPCode").SetMyValue("CUST01")
+                                               Find(Of TextEdit)(uc, "txtVoucherID").Text = voucher
+                                               Answers.Enqueue(DialogResult.Yes)
+                                               Press(uc, "btnSave")
+                                           End Sub)
+        Assert.Equal({"No data found!"}, noneFound)
+        Assert.Equal(197000D, CDec(netProceed))
+        Assert.Equal(-198000D, CDec(cost))
+        Assert.Equal(-1000D, CDec(gains))
+        Assert.Equal(800000D, CDec(left.Single()))
+        Assert.Contains(ObreRo.MainMdl.MYLanguage.Str_RecordsSaved, Messages)
+        Dim saved = StoreRows("BoAAAMultipurposeTrn").Single(Function(r) Convert.ToString(r("VoucherID")) = voucher)
+        Assert.Equal({"S5AMST01", "V", "CUST01"}, {"qMasterID", "EditType", "qCPCode"}.Select(Function(c) Convert.ToString(saved(c))).ToArray())
+        Assert.Equal({-200000D, 197000D, -1000D}, {"UnitFaceValue", "SCNetProceed", "Gains"}.Select(Function(c) CDec(saved(c))).ToArray())
+    End Sub
+
+    ' PORTFOLIO > Cash Currency Transfer: Save without a fund is refused; 10,000 MYR injected at a
+    ' rate of 0.25 works out 2,500 USD withdrawn, and Save sends both legs to the server, with the
+    ' bank accounts of the institutions picked, and clears the screen.
+    <Fact>
+    Public Sub CashCurrencyTransferWorksOutTheForeignLegAndSavesBothLegs()
+        SignIn()
+        Dim uc As New ObreRo.UCRPCashCurrencyTransfer
+        Dim remark As String = "S5A transfer " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim refused As String() = Nothing, foreignAmount As Decimal, fundAfter As Object = Nothing
+        ' The fund's payment entities, which the screen reads on choosing it (the sample funds have none).
+        AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "PaymentEntityLoc", "PE5", "PaymentEntityFor", "PE5")
+        OpenTab(uc, "Currency Transfer", Sub()
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCurrencyCode").SetMyValue("MYR")
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCurrencyCodeFor").SetMyValue("USD")
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFI").SetMyValue("MBB-MYR-01")
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFIFor").SetMyValue("MBB-USD-02")
+                                             Find(Of CalcEdit)(uc, "calcExchgRateFor").EditValue = 0.25D
+                                             Find(Of CalcEdit)(uc, "CalcAmount").EditValue = 10000D
+                                             Press(uc, "btnSave")
+                                             refused = Messages.ToArray()
+                                             Messages.Clear()
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFI").SetMyValue("MBB-MYR-01")
+                                             Find(Of CalcEdit)(uc, "CalcAmount").EditValue = 10000D
+                                             foreignAmount = CDec(Find(Of CalcEdit)(uc, "CalcAmountFor").EditValue)
+                                             Find(Of RichTextBox)(uc, "rtbRemarks").Text = remark
+                                             Press(uc, "btnSave")
+                                             fundAfter = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").EditValue
+                                         End Sub)
+        Assert.Equal({ObreRo.MainMdl.MYLanguage.Str_ValidationFail}, refused)
+        Assert.Equal(2500D, foreignAmount)
+        Assert.Equal({ObreRo.MainMdl.MYLanguage.Str_RecordSaved}, Messages)
+        Assert.Equal("", Convert.ToString(fundAfter))
+        Dim legs = StoreRows("BoAAACapitalTrn").Where(Function(r) Convert.ToString(r("Remarks")) = remark).OrderBy(Function(r) Convert.ToString(r("qTrnCode"))).ToArray()
+        Assert.Equal({"CI MYR MBB-MYR-01 10000", "CW USD MBB-USD-02 2500"}, legs.Select(Function(r) String.Join(" ", r("qTrnCode"), r("qCurrencyCode"), r("qBankAccNo"), CDec(r("Amount")))).ToArray())
+        Assert.Equal("FUND05", Convert.ToString(legs(0)("qFundCode")))
+    End Sub
+
+    ' PORTFOLIO > Cash Capital Transaction: a row without a fund is refused; an injection of 10,000
+    ' (its foreign proceed worked out at the rate shown) and a withdrawal of 2,500 to income are
+    ' listed with their signs, and answered Yes both reach the server.
+    <Fact>
+    Public Sub CashCapitalTransactionListsInjectionAndWithdrawalAndUploadsThem()
+        SignIn()
+        Dim uc As New ObreRo.UcRPCashCapitalTrn
+        Dim remark As String = "S5A capital " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim refused As String() = Nothing, rate As Decimal, listed As DataTable = Nothing
+        AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "PaymentEntityLoc", "PE5", "PaymentEntityFor", "PE5")
+        OpenTab(uc, "Capital Transaction", Sub()
+                                               Find(Of TextEdit)(uc, "txtTrAmount").Text = "10000"
+                                               Press(uc, "btnToGrid")
+                                               refused = Messages.ToArray()
+                                               Messages.Clear()
+                                               For Each leg In {New With {.Type = 0, .Amount = "10000"}, New With {.Type = 1, .Amount = "2500"}}
+                                                   Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
+                                                   Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCurrencyCode").SetMyValue("CAP*MYR")
+                                                   Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbBankCode").SetMyValue("MBB-CAP-05")
+                                                   Find(Of RadioGroup)(uc, "rgType").SelectedIndex = leg.Type
+                                                   Find(Of RadioGroup)(uc, "rgAccountType").SelectedIndex = leg.Type
+                                                   Find(Of TextEdit)(uc, "txtTrAmount").Text = leg.Amount
+                                                   Find(Of TextEdit)(uc, "txtRemark").Text = remark
+                                                   If leg.Type = 0 Then rate = CDec(Find(Of CalcEdit)(uc, "txtExchangeRate").EditValue)
+                                                   Press(uc, "btnToGrid")
+                                               Next
+                                               listed = CType(Find(Of GridControl)(uc, "gcCapital").DataSource, DataTable).Copy()
+                                               Answers.Enqueue(DialogResult.Yes)
+                                               Press(uc, "btnSave")
+                                           End Sub)
+        Assert.Equal({ObreRo.MainMdl.MYLanguage.Str_ValidateFail}, refused)
+        Assert.Equal({"10000 CAPT MBB-CAP-05", "-2500 INC MBB-CAP-05"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("UnitFaceValue")).ToString("0") & " " & CStr(r("AccType")) & " " & CStr(r("qBankAccNo"))).ToArray())
+        Assert.Equal(Math.Round(10000D / rate, 2), CDec(listed.Rows(0)("FCGrossProceed")))
+        Assert.Contains("2 " & ObreRo.MainMdl.MYLanguage.Str_RecordSaved, Messages)
+        Dim sent = StoreRows("dtCapital").Where(Function(r) Convert.ToString(r("Remark")) = remark).ToArray()
+        Assert.Equal({"FUND05", "FUND05"}, sent.Select(Function(r) CStr(r("qFundCode"))).ToArray())
+        Assert.Equal({10000D, -2500D}, sent.Select(Function(r) CDec(r("UnitFaceValue"))).ToArray())
+    End Sub
+    ' A placement sheet (CSH) of two back-office placements: {fund, rate, place date, maturity date, institution, type, amount, bank account, currency, remark}.
+    Private Shared Sub WritePlacementSheet(ByVal path As String, ByVal rows As Object()())
+        Using book As New XLWorkbook()
+            Dim sheet = book.AddWorksheet("CSH")
+            Dim header As String() = {"Group", "Fund", "Rate", "", "PlaceDate", "MaturityDate", "FI", "CashType", "Amount", "Dealer", "BankAcc", "Currency", "RollFlag", "MaturePrinciple", "MatureProfit", "ValuationMethod", "Remark"}
+            For c As Integer = 0 To header.Length - 1
+                sheet.Cell(1, c + 1).Value = header(c)
+            Next
+            For i As Integer = 0 To rows.Length - 1
+                Dim r = rows(i)
+                Dim n As Integer = i + 2
+                sheet.Cell("B" & n).Value = CStr(r(0)) : sheet.Cell("C" & n).Value = CDbl(r(1))
+                sheet.Cell("E" & n).Value = CDate(r(2)) : sheet.Cell("F" & n).Value = CDate(r(3))
+                sheet.Cell("G" & n).Value = CStr(r(4)) : sheet.Cell("H" & n).Value = CStr(r(5)) : sheet.Cell("I" & n).Value = CDbl(r(6))
+                sheet.Cell("K" & n).Value = CStr(r(7)) : sheet.Cell("L" & n).Value = CStr(r(8)) : sheet.Cell("Q" & n).Value = CStr(r(9))
+            Next
+            book.SaveAs(path)
+        End Using
+    End Sub
+
+    ' PORTFOLIO > Cash Placement Batch Process (back office, non-omnibus): a sheet naming an unknown
+    ' institution is listed with the server's message and not uploaded; corrected, both placements
+    ' are listed and uploaded, their rates sent as fractions.
+    <Fact>
+    Public Sub PlacementBatchUploadRefusesAnUnknownInstitutionAndUploadsThePlacements()
+        Dim badFile As String = "/tmp/s5a-placement-" & Guid.NewGuid().ToString("N") & ".xlsx"
+        Dim goodFile As String = badFile.Replace(".xlsx", "-ok.xlsx")
+        Dim remark As String = "S5A placement batch " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        SignIn()
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Dim first As Object() = {"FUND01", 3.65, bizDate, bizDate.AddDays(30), "CUST01", "FDP", 1000000.0, "ACC-S5A-1", "MYR", remark}
+        WritePlacementSheet(badFile, {first, New Object() {"fund02", 4.0, bizDate, bizDate.AddDays(60), "NOBANK9", "FDP", 250000.0, "ACC-S5A-2", "MYR", remark}})
+        WritePlacementSheet(goodFile, {first, New Object() {"fund02", 4.0, bizDate, bizDate.AddDays(60), "CUST02", "FDP", 250000.0, "ACC-S5A-2", "MYR", remark}})
+        Dim uc As New ObreRo.UCRPPlacementBatchUpload
+        Dim atBad As String() = Nothing, listed As List(Of String) = Nothing
+        OpenTab(uc, "Placement Batch Process", Sub()
+                                                   Find(Of RadioGroup)(uc, "rgType").SelectedIndex = 0
+                                                   Find(Of RadioGroup)(uc, "rgOffice").SelectedIndex = 0
+                                                   Find(Of RadioGroup)(uc, "rgOmnibus").SelectedIndex = 1
+                                                   ChooseFile(badFile)
+                                                   Press(uc, "btnBatchUpload")
+                                                   Press(uc, "btnUpload")
+                                                   atBad = Messages.ToArray()
+                                                   Assert.DoesNotContain(StoreRows("BONonOmnibus"), Function(r) r.Table.Columns.Contains("remark") AndAlso Convert.ToString(r("remark")) = remark)
+                                                   Messages.Clear()
+                                                   ChooseFile(goodFile)
+                                                   Press(uc, "btnBatchUpload")
+                                                   listed = ListedIn(Find(Of GridControl)(uc, "gcPlacement"), "fund")
+                                                   Press(uc, "btnUpload")
+                                               End Sub)
+        Assert.Contains("fi NOBANK9 not found", atBad)
+        Assert.Equal({"FUND01", "FUND02"}, listed.OrderBy(Function(f) f).ToArray())
+        Assert.Contains(Messages, Function(m) m.StartsWith("Placements Upload Done."))
+        Dim sent = StoreRows("BONonOmnibus").Where(Function(r) Convert.ToString(r("remark")) = remark).OrderBy(Function(r) Convert.ToString(r("fund"))).ToArray()
+        Assert.Equal({"FUND01 CUST01 FDP*MYR* 1000000 0.0365", "FUND02 CUST02 FDP*MYR* 250000 0.04"}, sent.Select(Function(r) String.Join(" ", r("fund"), r("fi"), r("stock"), CDec(r("amount")), CDec(r("rate")))).ToArray())
+        IO.File.Delete(badFile)
+        IO.File.Delete(goodFile)
+    End Sub
+End Class

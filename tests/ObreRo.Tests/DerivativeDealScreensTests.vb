@@ -1,0 +1,266 @@
+' The derivative event, structured product, linked note, trade matching, corporate exercise and Shariah
+' upload screens of the ribbon, created as their handlers create them, against the application server stand-in.
+Public Class DerivativeDealScreensTests
+
+    ' PORTFOLIO > Derivative Event Management: Enquiry lists the product's legs; a matured trade is
+    ' refused for a coupon, and for a close while its underlying is not set up; ticking a trade
+    ' ticks all its legs, and the coupon is executed for them.
+    <Fact>
+    Public Sub DerivativeEventManagementExecutesTheCouponOfTheTradesTicked()
+        SignIn()
+        Dim uc As New ObreRo.UcRPDEVEventMngt
+        Dim listed As List(Of String) = Nothing, ticked As List(Of String) = Nothing
+        Dim afterCoupon As Object = "unset"
+        OpenTab(uc, "DEV Event Management", Sub()
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").EditValue = "DDSSP01"
+                                                Press(uc, "btnEnquiry")
+                                                Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt")
+                                                Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+                                                Dim dt = CType(grid.DataSource, DataTable)
+                                                listed = ListedIn(grid, "qMasterID")
+                                                Dim handleOf = Function(id As String) view.GetRowHandle(dt.Rows.IndexOf(dt.Select("qMasterID = '" & id & "' AND MasterRow = 1")(0)))
+                                                view.SetRowCellValue(handleOf("DDSM2"), "SelectRow", True)
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                Press(uc, "btnExecuteCoupon")
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                Press(uc, "btnKO")
+                                                view.SetRowCellValue(handleOf("DDSM2"), "SelectRow", False)
+                                                view.SetRowCellValue(handleOf("DDSM1"), "SelectRow", True)
+                                                ticked = dt.Select("SelectRow = True").Select(Function(r) CStr(r("qUnderlyingCode"))).OrderBy(Function(x) x).ToList()
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                Press(uc, "btnExecuteCoupon")
+                                                afterCoupon = grid.DataSource
+                                            End Sub)
+        Assert.Equal({"DDSM1", "DDSM1", "DDSM2"}, listed.OrderBy(Function(x) x).ToArray())
+        Assert.Equal(6, Messages.Count)
+        Assert.Contains("ID: DDSM2 (Status: Matured)", Messages(1))
+        Assert.Equal("Confirm Close|Knockout selected trade(s)?", Messages(2))
+        Assert.Contains("DDSNOUL - Unlisted Underlying", Messages(3))
+        Assert.Equal({"Confirm Execute selected trade(s)?", "Done!"}, Messages.Skip(4).ToArray())
+        Assert.Equal({"1155", "5347"}, ticked.ToArray())
+        Assert.Null(afterCoupon)
+    End Sub
+
+    ' DERIVATIVE > Derivative Event View: the same screen opened to look only: Enquiry lists the
+    ' events, and the panel of dates, fee and event buttons is hidden.
+    <Fact>
+    Public Sub DerivativeEventViewListsEventsWithoutTheExecutePanel()
+        SignIn()
+        Dim uc As New ObreRo.UcRPDEVEventMngt
+        uc.set_Flag(True)
+        Dim listed As List(Of String) = Nothing, panelShown As Boolean = True, buttonShown As Boolean = True
+        OpenTab(uc, "Derivative Event View", Sub()
+                                                 Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbAgentCode").EditValue = "AGT01"
+                                                 Press(uc, "btnEnquiry")
+                                                 listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt"), "qStockCode")
+                                                 panelShown = Find(Of Control)(uc, "PanelControl1").Visible
+                                                 buttonShown = Find(Of Control)(uc, "btnExecuteCoupon").Visible
+                                             End Sub)
+        Assert.Empty(Messages)
+        Assert.Contains("DDSSP01", listed)
+        Assert.Contains("FKLI2603", listed)
+        Assert.False(panelShown)
+        Assert.False(buttonShown)
+    End Sub
+
+    ' PORTFOLIO > Shariah Reclassification Upload: Upload without the SC or Index picked is refused;
+    ' with Index picked the upload runs and the screen is cleared for the next one.
+    <Fact>
+    Public Sub ShariahReclassUploadNeedsTheSourcePicked()
+        SignIn()
+        Dim uc As New ObreRo.UcRPShariahReclassUpload
+        Dim pickedAfter As Object = Nothing, checkedAfter As Boolean = True
+        OpenTab(uc, "Shariah Reclassification Upload", Sub()
+                                                           Find(Of DevExpress.XtraEditors.CheckEdit)(uc, "chkUpdAAASec").Checked = True
+                                                           Press(uc, "BtnUploadReclass")
+                                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSCIndex").EditValue = "Index"
+                                                           Press(uc, "BtnUploadReclass")
+                                                           pickedAfter = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSCIndex").EditValue
+                                                           checkedAfter = Find(Of DevExpress.XtraEditors.CheckEdit)(uc, "chkUpdAAASec").Checked
+                                                       End Sub)
+        Assert.Equal({"Please select the SC or Index before clicking the Upload button", FendarenMultilingual.Class_EN_US.Str_UploadShariahFileDone}, Messages.ToArray())
+        Assert.Equal("", CStr(pickedAfter))
+        Assert.False(checkedAfter)
+    End Sub
+
+    ' PORTFOLIO > Trade Matching: Refresh lists each CTM broker of the trade day with its state
+    ' (allocations matched, waiting at CTM, or none) and counts the fund codes CTM sent that map to
+    ' no fund; a broker not on CTM is not listed. CTM Report opens the report viewer
+    ' (FormRRDxReportViewer) on the matched trades.
+    <Fact>
+    Public Sub TradeMatchingListsBrokersByStateAndOpensTheCtmReport()
+        SignIn()
+        Dim uc As New ObreRo.UCRPTradeMatchingList
+        Dim brokers As DataTable = Nothing, reportTitle As String = Nothing
+        OpenTab(uc, "Trade Matching", Sub()
+                                          Find(Of DevExpress.XtraEditors.DateEdit)(uc, "DtTradeDate").DateTime = New Date(2026, 12, 1)
+                                          Press(uc, "BtnRefresh")
+                                          brokers = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "GridBroker").DataSource, DataTable)
+                                          WhenShown(Of ObreRo.FormRRDxReportViewer)(Sub(f) reportTitle = f.Text)
+                                          Press(uc, "BtnCTMReport")
+                                          Dim waited As Date = Date.Now
+                                          While reportTitle Is Nothing AndAlso Date.Now < waited.AddSeconds(5)
+                                              Application.DoEvents()
+                                          End While
+                                      End Sub)
+        Dim stateOf = Function(cp As String) CStr(brokers.Select("qCPCode = '" & cp & "'")(0)("Status"))
+        Assert.Equal("Ready", stateOf("DDSBRK1"))
+        Assert.Equal("Pending", stateOf("DDSBRK2"))
+        Assert.Equal("Matched", stateOf("DDSBRK3"))
+        Assert.Equal(1, CInt(brokers.Select("qCPCode = 'DDSBRK1'")(0)("UnMatchFund")))
+        Assert.Empty(brokers.Select("qCPCode = 'BRK03'"))
+        Assert.Equal("CTM Matched Trade Report", reportTitle)
+        Assert.Empty(Messages)
+    End Sub
+
+    ' Fills a linked note as the user does: the underlying, the counterparty and the settlement
+    ' currency (which make its stock code), a maturity 91 days after settlement (the tenor is worked
+    ' out when the date is left), the principal, strike and yield, and one order line of the principal.
+    Private Shared Sub EnterLinkedNote(ByVal uc As ObreRo.UCRDLNKDealEntry, ByVal counterParty As String)
+        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbUnderlyingAsset").EditValue = "1155"
+        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCP").EditValue = counterParty
+        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSettCurr").EditValue = "MYR"
+        Dim maturity = Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtpMaturityDate")
+        maturity.Focus()
+        maturity.DateTime = CDate(Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtpStartSettleDate").EditValue).AddDays(91)
+        Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcPrincipalAmt").Focus()
+        Application.DoEvents()
+        Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcPrincipalAmt").Value = 150000
+        Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcStrikePrice").Value = 4.5D
+        Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcYTBank").Value = 5
+        CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcLNKDeal").MainView, DevExpress.XtraGrid.Views.Base.ColumnView).SetRowCellValue(0, "PrincipalAmt", 150000)
+    End Sub
+
+    ' PRIVATE BANKING > Linked Note Deal Entry and DERIVATIVE > Linked Note Allocation (both create the
+    ' screen in its front-office form): an order line without a fund is refused; with the fund the
+    ' order is saved under the note's stock code and the screen starts again.
+    <Fact>
+    Public Sub LinkedNoteOrderIsSavedForTheFundOfEachLine()
+        SignIn()
+        Dim uc As New ObreRo.UCRDLNKDealEntry
+        Dim stockCode As String = Nothing, tenor As String = Nothing, afterSave As String = Nothing
+        OpenTab(uc, "Linked Note Deal Entry", Sub()
+                                                  EnterLinkedNote(uc, "BRK01")
+                                                  tenor = Find(Of Control)(uc, "txtTenor").Text
+                                                  stockCode = Find(Of Control)(uc, "txtStockCode").Text
+                                                  Press(uc, "btnSave")
+                                                  CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcLNKDeal").MainView, DevExpress.XtraGrid.Views.Base.ColumnView).SetRowCellValue(0, "qFundCode", "DDSF1")
+                                                  Press(uc, "btnSave")
+                                                  afterSave = Find(Of Control)(uc, "txtStockCode").Text
+                                              End Sub)
+        Assert.Equal("91", tenor)
+        Assert.Equal("DLN*MYR*B01", stockCode)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_InvalidFundCode & "1", FendarenMultilingual.Class_EN_US.Str_RecordSaved}, Messages.ToArray())
+        Dim saved As DataRow = Assert.Single(AppServer.Store.Table("FoLnkPositionTrn").Select("qStockCode = 'DLN*MYR*B01' AND qFundCode = 'DDSF1'"))
+        Assert.Equal(150000D, CDec(saved("OrderPrincipalAmt")))
+        Assert.Equal("F", CStr(saved("Uploaded")))
+        Assert.Equal("", afterSave)
+    End Sub
+
+    ' PORTFOLIO > Linked Note Deal Entry (created with Set_Flag(False), the back-office form): the
+    ' back-office dates and Reverse are shown and the treasury dealer is not; without a counterparty
+    ' nothing is booked and the entries stay; with one the deal is booked and the screen starts again.
+    <Fact>
+    Public Sub LinkedNoteBackOfficeBooksTheDealOnceItsCounterpartyIsGiven()
+        SignIn()
+        Dim uc As New ObreRo.UCRDLNKDealEntry
+        uc.Set_Flag(False)
+        Dim reverseShown As Boolean = False, dealerShown As Boolean = True
+        Dim messagesWithoutCP As Integer = -1, principalKept As Decimal = 0, cpAfter As Object = "unset"
+        OpenTab(uc, "Linked Note Deal Entry", Sub()
+                                                  reverseShown = Find(Of Control)(uc, "btnReverse").Visible
+                                                  dealerShown = Find(Of Control)(uc, "txtTreasuryDealer").Visible
+                                                  EnterLinkedNote(uc, "")
+                                                  CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcLNKDeal").MainView, DevExpress.XtraGrid.Views.Base.ColumnView).SetRowCellValue(0, "qFundCode", "DDSF2")
+                                                  Press(uc, "btnSave")
+                                                  messagesWithoutCP = Messages.Count
+                                                  principalKept = Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcPrincipalAmt").Value
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCP").EditValue = "BRK01"
+                                                  Press(uc, "btnSave")
+                                                  cpAfter = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCP").EditValue
+                                              End Sub)
+        Assert.True(reverseShown)
+        Assert.False(dealerShown)
+        Assert.Equal(0, messagesWithoutCP)
+        Assert.Equal(150000D, principalKept)
+        Assert.Single(Messages)
+        Assert.Equal("", CStr(cpAfter))
+    End Sub
+
+    ' PORTFOLIO > Derivative Structure Product Screen: the product picked gives its currency and type;
+    ' 1,000 units at 1.02 give the gross; allocations short of the units are refused; allocated in
+    ' full to two funds the deal is sent, a deal row a fund, and the screen starts again.
+    <Fact>
+    Public Sub DerivativeStructureProductDealIsSentAllocatedToTwoFunds()
+        SignIn()
+        Dim uc As New ObreRo.ucRPDevMultipurpose
+        Dim currency As String = Nothing, derType As String = Nothing, gross As Object = Nothing, stockAfter As Object = "unset"
+        OpenTab(uc, "Derivative Structure Product Screen", Sub()
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").EditValue = "DDSSP01"
+                                                               currency = Find(Of Control)(uc, "txtCurrency").Text
+                                                               derType = Find(Of Control)(uc, "txtxDerType").Text
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCPCode").EditValue = "BRK01"
+                                                               Find(Of DevExpress.XtraEditors.TextEdit)(uc, "TxtPrice").EditValue = 1.02
+                                                               Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtUnit").EditValue = 1000
+                                                               gross = Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtGrossProceed").EditValue
+                                                               Dim view = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDevMP").MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+                                                               view.FocusedRowHandle = 0
+                                                               view.SetRowCellValue(0, "qFundCode", "DDSF1")
+                                                               view.FocusedRowHandle = 0
+                                                               view.SetRowCellValue(0, "UnitFaceValue", 600)
+                                                               Press(uc, "BtnSave")
+                                                               view.FocusedRowHandle = 1
+                                                               view.SetRowCellValue(1, "qFundCode", "DDSF2")
+                                                               view.FocusedRowHandle = 1
+                                                               view.SetRowCellValue(1, "UnitFaceValue", 400)
+                                                               Answers.Enqueue(DialogResult.Yes)
+                                                               Press(uc, "BtnSave")
+                                                               stockAfter = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").EditValue
+                                                           End Sub)
+        Assert.Equal("MYR", currency)
+        Assert.Equal("ELN", derType)
+        Assert.Equal(-1020.0, CDbl(gross))
+        Assert.Equal({"The sum of the total Allocated Units|Amount|Expenses does not match the Total Units|Amount|Expenses. Please check!", "Would you like to continue save?", "Done"}, Messages.ToArray())
+        Dim sent = AppServer.Store.Table("DevTable").Select("qStockCode = 'DDSSP01'")
+        Assert.Equal({"DDSF1:600:-612", "DDSF2:400:-408"}, sent.Select(Function(r) CStr(r("qFundCode")) & ":" & CDbl(r("UnitFaceValue")) & ":" & CDbl(r("SCGrossProceed"))).OrderBy(Function(x) x).ToArray())
+        Assert.Equal("", CStr(stockAfter))
+    End Sub
+    ''' <summary>Opens a look-up's list with its Ellipsis button (which loads it) and picks the value.</summary>
+    Private Shared Sub PickFromList(ByVal root As Control, ByVal name As String, ByVal value As Object)
+        Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
+        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
+        combo.ClosePopup()
+        combo.EditValue = value
+    End Sub
+
+    ' PORTFOLIO > Multi Purpose Corporate Exercise: Search without a stock lists nothing; with it each
+    ' fund's holding is listed; a cost ratio of 0.4 on cost and new units of 1 for 4 held give each
+    ' fund's cost moved, proceeds and new totals; Save posts them to the output stock, one a fund.
+    <Fact>
+    Public Sub MultiPurposeCorporateExercisePostsEachFundsShareOfTheExercise()
+        SignIn()
+        Dim uc As New ObreRo.UCRPMultiPurposeCorpExe
+        Dim withoutStock As Object = "unset", listed As DataTable = Nothing
+        OpenTab(uc, "Multi Purpose Corporate Exercise", Sub()
+                                                            Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcMPCorpEvt")
+                                                            Press(uc, "btnSearch")
+                                                            withoutStock = grid.DataSource
+                                                            PickFromList(uc, "CmbStock", "DDSCE01")
+                                                            PickFromList(uc, "OutputStockCode", "DDSCE02")
+                                                            Press(uc, "btnSearch")
+                                                            Find(Of DevExpress.XtraEditors.RadioGroup)(uc, "rgCalcBasis").SelectedIndex = 1
+                                                            Find(Of DevExpress.XtraEditors.TextEdit)(uc, "TxtCostRatio").Text = "0.4"
+                                                            Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtUnitDenominator").Text = "4"
+                                                            Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtUnitNumerator").Text = "1"
+                                                            listed = CType(grid.DataSource, DataTable).Copy()
+                                                            Press(uc, "btnSave")
+                                                        End Sub)
+        Assert.Null(withoutStock)
+        Dim figuresOf = Function(fund As String) String.Join("/", {"TranCostSC", "Proceed", "NewTotalCost", "TranUnitFaceValue", "NewTotalHolding"}.Select(Function(c) CDbl(listed.Select("FundCode = '" & fund & "'")(0)(c)).ToString()))
+        Assert.Equal("10000/-10000/35000/2500/12500", figuresOf("DDSF1"))
+        Assert.Equal("3600/-3600/12600/1000/5000", figuresOf("DDSF2"))
+        Assert.Equal({"2 " & FendarenMultilingual.Class_EN_US.Str_RecordSaved}, Messages.ToArray())
+        Dim posted = AppServer.Store.Table("BoAAAPositionTrn").Select("qStockCode = 'DDSCE02' AND qRefStockCode = 'DDSCE01'")
+        Assert.Equal({"DDSF1:2500:-10000", "DDSF2:1000:-3600"}, posted.Select(Function(r) CStr(r("qFundCode")) & ":" & CDbl(r("UnitFaceValue")) & ":" & CDbl(r("Proceed"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+End Class

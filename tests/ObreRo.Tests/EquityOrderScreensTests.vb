@@ -1,0 +1,323 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+
+' The equity order screens of the EQUITY ribbon page (order amendment, re-allocation, single fund
+' order, print confirmation, broker confirmation email) and the Universal Product Transaction,
+' created as their ribbon handlers create them, against the application server stand-in.
+Public Class EquityOrderScreensTests
+
+    Private Shared Function View(ByVal root As Control, ByVal gridName As String) As GridView
+        Return CType(Find(Of GridControl)(root, gridName).MainView, GridView)
+    End Function
+
+    Private Shared Function Parameter(ByVal report As ReportDocument, ByVal index As Integer) As Object
+        Return CType(report.ParameterFields(index).CurrentValues(0), ParameterDiscreteValue).Value
+    End Function
+
+    ' Presses a key in the grid's rows as the user would.
+    Private Shared Sub PressKeyInGrid(ByVal grid As GridControl, ByVal key As Keys)
+        Dim rows As Control = CType(GetType(GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grid), Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New KeyEventArgs(key)})
+    End Sub
+
+    ' EQUITY > Print Confirmation (the local dialog, used when no web report viewer is set up):
+    ' OK with no purchase/sale choice is refused; Foreign + Sales opens the foreign confirmation
+    ' report for the sales of the foreign business date; the local report's file is missing, so
+    ' the check refuses it with the path.
+    <Fact>
+    Public Sub PrintConfirmationChoiceOpensTheForeignSalesReportAndAMissingReportIsRefused()
+        SignIn()
+        IO.Directory.CreateDirectory("/tmp/ObreRoReports")
+        IO.File.WriteAllText("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Foreign.rpt", "")
+        IO.File.Delete("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Local.rpt")
+        Dim frmRSPrintConfirmation As New ObreRo.FormRadarStockPrintConfirmation
+        Dim refused As List(Of String) = Nothing, stayedOpen As Boolean = False
+        OpenDialog(frmRSPrintConfirmation, Sub()
+                                               Find(Of RadioGroup)(frmRSPrintConfirmation, "rgLocal").SelectedIndex = 1
+                                               Find(Of RadioGroup)(frmRSPrintConfirmation, "rgPurchase").SelectedIndex = -1
+                                               Press(frmRSPrintConfirmation, "BtnOK")
+                                               refused = Messages.ToList()
+                                               stayedOpen = frmRSPrintConfirmation.Visible
+                                               Find(Of RadioGroup)(frmRSPrintConfirmation, "rgPurchase").SelectedIndex = 1
+                                               Press(frmRSPrintConfirmation, "BtnOK")
+                                           End Sub)
+        Assert.Equal({"Please do the selection before click the button."}, refused.ToArray())
+        Assert.True(stayedOpen)
+        Dim strlocalnpurchase As String = "", strsales As String = ""
+        frmRSPrintConfirmation.returnLocalnPurchase(strlocalnpurchase, strsales)
+        Assert.Equal("1", strlocalnpurchase)
+        Assert.Equal("SS", strsales)
+
+        ' As the handler does for a single side.
+        Dim UCPrintComfirmation As New ObreRo.UcRSPrintComfirmation
+        ObreRo.UcRSPrintComfirmation.SetTrnCode(strsales)
+        ObreRo.UcRSPrintComfirmation.SetLocalForeign(CInt(strlocalnpurchase))
+        Assert.True(ObreRo.UcRSPrintComfirmation.CheckReportExist())
+        Dim report As ReportDocument = Nothing
+        OpenTab(UCPrintComfirmation, "Sales Confirmation", Sub()
+                                                              report = CType(Find(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(UCPrintComfirmation, "CrystalReportViewer").ReportSource, ReportDocument)
+                                                          End Sub)
+        Assert.Empty(Messages)
+        Dim foreignDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(1, 0)
+        Assert.Equal("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Foreign.rpt", report.FilePath)
+        Assert.Equal(FendarenMultilingual.Class_EN_US.Str_EquitySalesListingon & foreignDate.ToString("d"), CStr(Parameter(report, 0)))
+        Assert.Equal("SS", CStr(Parameter(report, 2)))
+        Assert.Equal("admin", CStr(Parameter(report, 3)))
+
+        ' Local: its report file is not there.
+        Messages.Clear()
+        ObreRo.UcRSPrintComfirmation.SetLocalForeign(0)
+        Assert.False(ObreRo.UcRSPrintComfirmation.CheckReportExist())
+        Assert.Contains(Messages, Function(m) m.Contains("does not exist") AndAlso m.Contains("crRSBrokerConfirmationAllTran_Local.rpt"))
+    End Sub
+
+    ' EQUITY > Generate Broker Confirmation: with no mail program registered the draft is refused;
+    ' with one, the draft for the broker chosen is written (the Outlook stand-in's outbox) with the
+    ' broker's code and name.
+    <Fact>
+    Public Sub BrokerConfirmationEmailIsDraftedForTheChosenBrokerOnlyWithAMailProgram()
+        SignIn()
+        Const mailKey As String = "SOFTWARE\Clients\Mail"
+        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(mailKey, False)
+        Dim outbox As String = Microsoft.Office.Interop.Outlook.MailItem.OutboxFolder
+        IO.Directory.CreateDirectory(outbox)
+        Dim before As New HashSet(Of String)(IO.Directory.GetFiles(outbox))
+        Dim refused As List(Of String) = Nothing
+        Dim frmRadarStockGenerateBrokerConfirmationEmail As New ObreRo.FormRadarStockGenBroComEmail()
+        Try
+            OpenDialog(frmRadarStockGenerateBrokerConfirmationEmail, Sub()
+                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(frmRadarStockGenerateBrokerConfirmationEmail, "CmbCounterParty").SetMyValue("BRK02")
+                                                                         Press(frmRadarStockGenerateBrokerConfirmationEmail, "BtnGen")
+                                                                         refused = Messages.ToList()
+                                                                         Assert.Empty(IO.Directory.GetFiles(outbox).Where(Function(f) Not before.Contains(f)))
+                                                                         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\" & mailKey, "", "Mail stand-in")
+                                                                         Press(frmRadarStockGenerateBrokerConfirmationEmail, "BtnGen")
+                                                                     End Sub)
+        Finally
+            Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(mailKey, False)
+        End Try
+        Assert.Equal({"No default email client detected, unable to generate confirmation email"}, refused.ToArray())
+        Dim drafts As String() = IO.Directory.GetFiles(outbox).Where(Function(f) Not before.Contains(f)).ToArray()
+        Assert.Single(drafts)
+        Dim mail As String = IO.File.ReadAllText(drafts(0))
+        Dim subjectLine As String = mail.Split({vbCrLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("Subject: "))
+        Dim subject As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(subjectLine.Replace("Subject: =?utf-8?B?", "").Replace("?=", "")))
+        Assert.Equal("Client Trades " & Date.Now.ToShortDateString() & " (BRK02)", subject)
+        Dim bodyText As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(mail.Split({vbCrLf & vbCrLf}, StringSplitOptions.None)(2).Split({vbCrLf & "--"}, StringSplitOptions.None)(0)))
+        Assert.Contains("Executing Firm: BRK02 - Epsilon Securities", bodyText)
+    End Sub
+
+    ' EQUITY > Order Amendment: picking the stock opens its order list; the order group picked
+    ' there is loaded with its funds; a fund's rule maximum opens its limit details; saving with
+    ' every quantity 0 is refused; new quantities, price and broker are saved to the orders.
+    <Fact>
+    Public Sub OrderAmendmentLoadsThePickedOrderGroupAndSavesNewQuantitiesPriceAndBroker()
+        SignIn()
+        Dim UCRSOrderAmendment As New ObreRo.UcRSOrderAmendment
+        Dim limitTitle As String = Nothing, listed As Integer = 0, zeroRefused As List(Of String) = Nothing
+        OpenTab(UCRSOrderAmendment, "Order Amendment", Sub()
+                                                           WhenShown(Of ObreRo.FormRadarStockOrderList)(Sub(list)
+                                                                                                           listed = View(list, "GridOrderList").RowCount
+                                                                                                           DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList"))
+                                                                                                       End Sub)
+                                                           Find(Of LookUpEdit)(UCRSOrderAmendment, "CmbStock").EditValue = "5225"
+                                                           Dim grid As GridView = View(UCRSOrderAmendment, "GridOrderAmend")
+                                                           Assert.Equal(2, grid.RowCount)
+                                                           Assert.Equal("Epsilon Securities", Find(Of TextEdit)(UCRSOrderAmendment, "TxtCPName").Text)
+                                                           Assert.Equal("IHH Healthcare Berhad", Find(Of LabelControl)(UCRSOrderAmendment, "LblSecurityName").Text)
+                                                           Assert.Equal(0, Find(Of ComboBoxEdit)(UCRSOrderAmendment, "CmbTranType").SelectedIndex)
+
+                                                           ' The rule maximum of the first fund: its limit details.
+                                                           WhenShown(Of ObreRo.FormLimitDetails)(Sub(f) limitTitle = f.Text)
+                                                           grid.FocusedRowHandle = 0
+                                                           grid.FocusedColumn = grid.Columns("RuleMax")
+                                                           DoubleClickGrid(Find(Of GridControl)(UCRSOrderAmendment, "GridOrderAmend"))
+
+                                                           grid.SetRowCellValue(0, "Quantity", 0)
+                                                           grid.SetRowCellValue(1, "Quantity", 0)
+                                                           Messages.Clear()
+                                                           Press(UCRSOrderAmendment, "BtnSave")
+                                                           zeroRefused = Messages.ToList()
+
+                                                           grid.SetRowCellValue(0, "Quantity", 4000)
+                                                           grid.SetRowCellValue(1, "Quantity", 1500)
+                                                           Find(Of TextEdit)(UCRSOrderAmendment, "TxtPrice").Text = "8.60"
+                                                           Find(Of FendarenControls.FendarenLookUpEdit)(UCRSOrderAmendment, "CmbBroker").SetMyValue("BRK01")
+                                                           Messages.Clear()
+                                                           Press(UCRSOrderAmendment, "BtnSave")
+                                                       End Sub)
+        Assert.Equal(2, listed)
+        Assert.Equal("Limit Details - FUND01 / 5225", limitTitle)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_0Quantity}, zeroRefused.ToArray())
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_SuccessfullySaved_Order}, Messages.ToArray())
+        Dim saved As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = 'GRPE0005225A'", "qFundCode")
+        Assert.Equal({4000.0, 1500.0}, saved.Select(Function(r) CDbl(r("OrderQty"))).ToArray())
+        Assert.All(saved, Sub(r)
+                              Assert.Equal(8.6, CDbl(r("OrderPrice")))
+                              Assert.Equal("BRK01", CStr(r("qCPCode")))
+                              Assert.Equal("admin", CStr(r("KeyInBy")))
+                          End Sub)
+        Assert.Equal(34400.0, CDbl(saved(0)("OrderCost")))
+    End Sub
+
+    ' PRIVATE BANKING > EQT Print Confirmation: the purchase and sale confirmation of every
+    ' transaction code, on the local layout and business date.
+    <Fact>
+    Public Sub EqtPrintConfirmationShowsTheLocalReportOfAllTransactions()
+        SignIn()
+        IO.Directory.CreateDirectory("/tmp/ObreRoReports")
+        IO.File.WriteAllText("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Local.rpt", "")
+        Dim uc As New ObreRo.UcRSPrintComfirmation
+        ObreRo.UcRSPrintComfirmation.SetTrnCode("ALL")
+        ObreRo.UcRSPrintComfirmation.SetLocalForeign(0)
+        Dim report As ReportDocument = Nothing
+        OpenTab(uc, "Purchase and Sale Transaction Confirmation", Sub()
+                                                                     report = CType(Find(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(uc, "CrystalReportViewer").ReportSource, ReportDocument)
+                                                                 End Sub)
+        Assert.Empty(Messages)
+        Dim localDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Assert.Equal("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Local.rpt", report.FilePath)
+        Assert.Equal(FendarenMultilingual.Class_EN_US.Str_TransactionListingon & localDate.ToString("d"), CStr(Parameter(report, 0)))
+        Assert.Equal("*", CStr(Parameter(report, 2)))
+    End Sub
+
+    ' PORTFOLIO > Universal Product Transaction: a new product bought for two funds; saving while
+    ' the funds' units fall short of the deal's is refused; with the funds' limits and NAV filled
+    ' in by the server, the deal is saved as one position transaction a fund and the product is
+    ' created.
+    <Fact>
+    Public Sub UniversalProductTransactionBuysANewProductForTwoFunds()
+        SignIn()
+        Dim ucTemp As New ObreRo.UcRPUniversalProductTran
+        Dim stockCode As String = "GEN" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        Dim shortRefused As List(Of String) = Nothing, cost As String = Nothing, proceed As String = Nothing
+        Dim firstRow As DataRow = Nothing
+        OpenTab(ucTemp, "Universal Product Transaction", Sub()
+                                                            Find(Of CheckEdit)(ucTemp, "chkNew").Checked = True
+                                                            Find(Of TextEdit)(ucTemp, "txtNewStockCode").Text = stockCode
+                                                            Find(Of MemoEdit)(ucTemp, "mmStockName").Text = "Healthcare structured note"
+                                                            Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "cmbDerType").SetMyValue("NOTE")
+                                                            Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "cmbRiskCP").SetMyValue("BRK01")
+                                                            Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "cmbCurrency").SetMyValue("MYR")
+                                                            Find(Of TextEdit)(ucTemp, "txtUnit").Text = "1000"
+                                                            Find(Of TextEdit)(ucTemp, "txtPrice").Text = "1.5"
+                                                            Find(Of TextEdit)(ucTemp, "txtExpenses").Text = "30"
+                                                            cost = Find(Of TextEdit)(ucTemp, "txtCost").Text
+                                                            proceed = Find(Of TextEdit)(ucTemp, "txtProceed").Text
+                                                            Dim gcUPT As GridControl = Find(Of GridControl)(ucTemp, "gcUPT")
+                                                            Dim gvUPT As GridView = CType(gcUPT.MainView, GridView)
+                                                            gvUPT.FocusedRowHandle = 0
+                                                            gvUPT.SetRowCellValue(0, "qFundCode", "FUND01")
+                                                            gvUPT.FocusedRowHandle = 0
+                                                            gvUPT.SetRowCellValue(0, "UnitFaceValue", 600)
+                                                            firstRow = CType(gcUPT.DataSource, DataTable).Rows(0)
+                                                            Press(ucTemp, "btnSave")
+                                                            shortRefused = Messages.ToList()
+
+                                                            PressKeyInGrid(gcUPT, Keys.Enter)
+                                                            gvUPT.FocusedRowHandle = 1
+                                                            gvUPT.SetRowCellValue(1, "qFundCode", "FUND02")
+                                                            gvUPT.FocusedRowHandle = 1
+                                                            gvUPT.SetRowCellValue(1, "UnitFaceValue", 400)
+                                                            Messages.Clear()
+                                                            Press(ucTemp, "btnSave")
+                                                        End Sub)
+        Assert.Equal("1500", cost)
+        Assert.Equal("-1530", proceed)
+        Assert.Equal(-918.0, CDbl(firstRow("NetProceed")))
+        Assert.Equal(50000000.0, CDbl(firstRow("NAV")))
+        Assert.True(CDbl(firstRow("MaxLimitAdj")) > 918)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_DciPrincipalAmtValidate}, shortRefused.ToArray())
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_Saved}, Messages.ToArray())
+        Dim saved As DataRow() = AppServer.Store.Table("BoAAAPositionTrn").Select("qStockCode = '" & stockCode & "'", "qFundCode")
+        Assert.Equal({"FUND01", "FUND02"}, saved.Select(Function(r) CStr(r("qFundCode"))).ToArray())
+        Assert.Equal({600.0, 400.0}, saved.Select(Function(r) CDbl(r("UnitFaceValue"))).ToArray())
+        Assert.Equal({-918.0, -612.0}, saved.Select(Function(r) CDbl(r("NetProceed"))).ToArray())
+        Assert.All(saved, Sub(r)
+                              Assert.Equal("GO", CStr(r("qTrnCode")))
+                              Assert.Equal(CStr(saved(0)("ParcelID")), CStr(r("ParcelID")))
+                              Assert.Equal("BRK01", CStr(r("qCPCode")))
+                          End Sub)
+        Assert.Equal("Healthcare structured note", CStr(AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & stockCode & "'").Single()("StockName")))
+    End Sub
+
+    ' EQUITY > Re-Allocation: picking the stock opens its allocated orders; the group picked there is
+    ' loaded with what each fund was allocated; saving while the units allocated fall short of the
+    ' units done is refused; the new split is saved to the orders.
+    <Fact>
+    Public Sub ReAllocationSplitsTheUnitsDoneAnewBetweenTheFunds()
+        SignIn()
+        Dim UCRsReAllocation As New ObreRo.UcRSReAllocation
+        Dim shortRefused As List(Of String) = Nothing, listed As Integer = 0
+        Dim totalOrder As String = Nothing, unitDone As String = Nothing, broker As String = Nothing, loaded As List(Of String) = Nothing
+        OpenTab(UCRsReAllocation, "Re-Allocation", Sub()
+                                                       WhenShown(Of ObreRo.FormRadarStockOrderList)(Sub(list)
+                                                                                                       listed = View(list, "GridOrderList").RowCount
+                                                                                                       DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList"))
+                                                                                                   End Sub)
+                                                       Find(Of LookUpEdit)(UCRsReAllocation, "CmbStock").EditValue = "5819"
+                                                       Dim grid As GridView = View(UCRsReAllocation, "GridOrderAllocation")
+                                                       loaded = Enumerable.Range(0, grid.RowCount).Select(Function(i) CStr(grid.GetRowCellValue(i, "qFundCode")) & "=" & CDbl(grid.GetRowCellValue(i, "Quantity"))).ToList()
+                                                       totalOrder = Find(Of TextEdit)(UCRsReAllocation, "TxtTotalOrder").Text
+                                                       unitDone = Find(Of TextEdit)(UCRsReAllocation, "TxtTotalUnitDone").Text
+                                                       broker = Find(Of TextEdit)(UCRsReAllocation, "TxtCPName").Text
+                                                       grid.SetRowCellValue(0, "Quantity", 3500)
+                                                       grid.SetRowCellValue(1, "Quantity", 1000)
+                                                       Messages.Clear()
+                                                       Press(UCRsReAllocation, "BtnSave")
+                                                       shortRefused = Messages.ToList()
+                                                       grid.SetRowCellValue(1, "Quantity", 1500)
+                                                       Messages.Clear()
+                                                       Press(UCRsReAllocation, "BtnSave")
+                                                   End Sub)
+        Assert.Equal(2, listed)
+        Assert.Equal({"FUND01=3000", "FUND02=2000"}, loaded.ToArray())
+        Assert.Equal("5,000.00", totalOrder)
+        Assert.Equal("5,000.00", unitDone)
+        Assert.Equal("Epsilon Securities", broker)
+        Assert.Equal({"500.00" & FendarenMultilingual.Class_EN_US.Str_AllocateRemainingUnit}, shortRefused.ToArray())
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_ReAllocationCompleted}, Messages.ToArray())
+        Dim saved As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = 'GRPE0005819R'", "qFundCode")
+        Assert.Equal({3500.0, 1500.0}, saved.Select(Function(r) CDbl(r("AlloQty"))).ToArray())
+        Assert.Equal({70000.0, 30000.0}, saved.Select(Function(r) CDbl(r("AlloMv"))).ToArray())
+        Assert.All(saved, Sub(r)
+                              Assert.Equal("PA", CStr(r("OmgeoFlag")))
+                              Assert.Equal(20.0, CDbl(r("VWAP")))
+                              Assert.Equal("admin", CStr(r("KeyInBy")))
+                          End Sub)
+    End Sub
+
+    ' EQUITY > Single Fund: choosing the fund lists its equity holdings, each weighed in the fund's
+    ' NAV at its last price; saving with no quantity ordered is refused.
+    <Fact>
+    Public Sub SingleFundOrderListsTheFundsHoldingsAndRefusesAnEmptyOrder()
+        SignIn()
+        Dim UCOrderSingleFund As New ObreRo.UcRSOrderSingleFund
+        Dim listed As DataTable = Nothing, fundName As String = Nothing, fundValue As String = Nothing
+        OpenTab(UCOrderSingleFund, "Order Single Fund", Sub()
+                                                            Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(UCOrderSingleFund, "CmbFundCode")
+                                                            fund.SetMyValue("FUND03")
+                                                            ' the user leaves the field
+                                                            GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fund, {EventArgs.Empty})
+                                                            listed = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                            fundName = Find(Of TextEdit)(UCOrderSingleFund, "TxtFundName").Text
+                                                            fundValue = Find(Of TextEdit)(UCOrderSingleFund, "TxtFundValue").Text
+                                                            Messages.Clear()
+                                                            Press(UCOrderSingleFund, "btnSave")
+                                                        End Sub)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_0Quantity}, Messages.ToArray())
+        Assert.Equal("Global Balanced Fund", fundName)
+        Assert.Equal("8,000,000.00", fundValue)
+        Dim ihh As DataRow = listed.Select("qStockCode = '5225'").Single()
+        Assert.Equal(2000.0, CDbl(ihh("CurrentHolding")))
+        Assert.Equal(0.213, CDbl(ihh("CPercent")))
+        Assert.Equal("True", CStr(ihh("Veto")))
+        Dim bank As DataRow = listed.Select("qStockCode = '5819'").Single()
+        Assert.Equal(1000.0, CDbl(bank("CurrentHolding")))
+        Assert.Equal(0.2512, CDbl(bank("CPercent")))
+    End Sub
+
+End Class

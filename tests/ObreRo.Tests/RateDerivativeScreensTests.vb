@@ -1,0 +1,83 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+
+' The rate derivative deal screens of FormOnePortFolioMain.4.vb (PORTFOLIO > Interest Rate Swap Deal
+' Entry, Forward Rate Agreement), created as their ribbon handlers create them, against the
+' application server stand-in: the allocation grid takes its columns and each fund's limits from
+' IRSDTwithLimit, and a deal allocated to two funds is saved.
+Public Class RateDerivativeScreensTests
+
+    Private Shared Function Allocate(ByVal grid As GridControl, ByVal ParamArray fundsAndUnits() As Object) As DataTable
+        Dim dt As DataTable = CType(grid.DataSource, DataTable)
+        For i As Integer = 0 To fundsAndUnits.Length - 1 Step 2
+            Dim row As DataRow = If(i \ 2 < dt.Rows.Count, dt.Rows(i \ 2), dt.Rows.Add())
+            row("qFundCode") = fundsAndUnits(i)
+            row("UnitFaceValue") = fundsAndUnits(i + 1)
+        Next
+        Return dt
+    End Function
+
+    ' PORTFOLIO > Forward Rate Agreement: the grid has the allocation columns; two funds' units that
+    ' fall short of the total face value are refused, and once they match the deal is saved with
+    ' both funds' rows and the fund limits the service worked out.
+    <Fact>
+    Public Sub FraDealEntryRefusesAnAllocationShortOfTheTotalThenSavesBothFunds()
+        SignIn()
+        Dim uc As New UCRPFRADealEntry
+        Dim units As Integer = New Random().Next(100, 900) * 1000
+        OpenTab(uc, "FRA Deal Entry", Sub()
+                                          Dim grid = Find(Of GridControl)(uc, "gcFRA")
+                                          Dim dt As DataTable = CType(grid.DataSource, DataTable)
+                                          Assert.True(dt.Columns.Contains("qFundCode") AndAlso dt.Columns.Contains("UnitFaceValue") AndAlso dt.Columns.Contains("MaxLimitAdj"))
+                                          Find(Of TextEdit)(uc, "txtMonth").Text = "3"
+                                          Find(Of TextEdit)(uc, "txtStartMonth").Text = "3"
+                                          Find(Of TextEdit)(uc, "txtStockCode").Text = "FRAS6B01"
+                                          Find(Of BaseEdit)(uc, "cmbSettCurr").EditValue = "MYR"
+                                          Find(Of BaseEdit)(uc, "cmbCounterParty").EditValue = "BRK01"
+                                          Find(Of BaseEdit)(uc, "cmbFloatIndex").EditValue = "KLIBOR3M"
+                                          Find(Of BaseEdit)(uc, "calcFixRate").EditValue = 3.5D
+                                          Find(Of BaseEdit)(uc, "calcTtlFaceValue").EditValue = CDec(units + 1000000)
+                                          Allocate(grid, "FUND01", CDbl(units), "FUND02", 500000.0)
+                                          Press(uc, "btnSave")
+                                          Assert.True(Messages.Count = 1, String.Join(" | ", Messages))
+                                          Allocate(grid, "FUND01", CDbl(units), "FUND02", 1000000.0)
+                                          Press(uc, "btnSave")
+                                      End Sub)
+        Assert.Equal(2, Messages.Count)
+        Dim saved = AppServer.Store.Table("FRATrn").Select("UnitFaceValue = " & units & " AND qFundCode = 'FUND01'")
+        Assert.Single(saved)
+    End Sub
+
+    ' PORTFOLIO > Interest Rate Swap Deal Entry: the grid has the allocation columns; a deal without
+    ' its counterparty is refused as missing information, and with it the two funds' rows are saved.
+    <Fact>
+    Public Sub IrsDealEntryRefusesADealWithoutCounterpartyThenSavesBothFunds()
+        SignIn()
+        Dim uc As New UCRPIRSDealEntry
+        Dim units As Integer = New Random().Next(100, 900) * 1000
+        Dim shown As New List(Of String)
+        OpenTab(uc, "IRS Deal Entry", Sub()
+                                          Dim grid = Find(Of GridControl)(uc, "gcIRS")
+                                          Dim dt As DataTable = CType(grid.DataSource, DataTable)
+                                          Assert.True(dt.Columns.Contains("qFundCode") AndAlso dt.Columns.Contains("UnitFaceValue") AndAlso dt.Columns.Contains("MaxLimitAdj"))
+                                          Find(Of TextEdit)(uc, "txtStockCode").Text = "IRSS6B01"
+                                          Find(Of BaseEdit)(uc, "cmbSettCurr").EditValue = "MYR"
+                                          Find(Of BaseEdit)(uc, "cmbFloatIndex").EditValue = "KLIBOR3M"
+                                          Find(Of TextEdit)(uc, "txtFrequency").Text = "4"
+                                          Find(Of TextEdit)(uc, "txtFixTenor").Text = "5"
+                                          Find(Of TextEdit)(uc, "txtValCode").Text = "IRSS6B01*5Y"
+                                          Find(Of BaseEdit)(uc, "calcFixedRate").EditValue = 3.75D
+                                          Allocate(grid, "FUND01", CDbl(units), "FUND02", 250000.0)
+                                          Press(uc, "btnSave")
+                                          shown.AddRange(Messages)
+                                          Find(Of BaseEdit)(uc, "cmbCounterParty").EditValue = "BRK01"
+                                          Allocate(grid, "FUND01", CDbl(units), "FUND02", 250000.0)
+                                          Press(uc, "btnSave")
+                                      End Sub)
+        Assert.True(shown.Count = 1, String.Join(" | ", Messages))
+        Assert.Equal(2, Messages.Count)
+        Dim saved = AppServer.Store.Table("IRSTrn").Select("UnitFaceValue = " & units & " AND qFundCode = 'FUND01'")
+        Assert.Single(saved)
+    End Sub
+
+End Class

@@ -1,0 +1,254 @@
+' The report screens of the ribbon (report previews opened by report id, the report wizard's tools,
+' the user status report and the report designer), created as their handlers create them, against
+' the application server stand-in.
+Public Class ReportScreensTests
+
+    ''' <summary>The report file the wizard record names, as a blank placeholder in the report folder
+    ''' (the company setting CrystalReportPath, relative to the working folder).</summary>
+    Private Shared Sub PlaceReportFile(ByVal fileName As String)
+        ' joined as the preview joins them, by plain concatenation
+        Dim path As String = FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & fileName
+        If IO.Path.GetDirectoryName(path) <> "" Then IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
+        If Not IO.File.Exists(path) Then IO.File.WriteAllText(path, "")
+    End Sub
+
+    ''' <summary>What the preview buttons' handlers do: the report id, then SetParameter (which shows the
+    ''' parameter dialog), then the preview docked in a window of its own; the step fills the dialog.</summary>
+    Private Shared Function RunPreview(ByVal rptId As String, ByVal fillParameters As Action(Of ObreRo.FormRRAutoParam), ByVal thenOnPreview As Action(Of ObreRo.UCRRReportPreview)) As ObreRo.UCRRReportPreview
+        Dim uc As New ObreRo.UCRRReportPreview
+        Dim window As New Form
+        OpenDialog(window, Sub()
+                               If fillParameters IsNot Nothing Then WhenShown(Of ObreRo.FormRRAutoParam)(fillParameters)
+                               Try
+                                   uc.SetRptID = rptId
+                                   uc.SetParameter(Nothing, Nothing, False)
+                               Catch ex As Exception
+                                   If ex.Message = "CANCEL" Then Return
+                                   Throw
+                               End Try
+                               uc.Dock = DockStyle.Fill
+                               uc.Visible = True
+                               window.Controls.Add(uc)
+                               If thenOnPreview IsNot Nothing Then thenOnPreview(uc)
+                           End Sub)
+        Return uc
+    End Function
+
+    Private Shared Function ReportShown(ByVal uc As ObreRo.UCRRReportPreview) As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Return CType(CType(AllControls(uc).First(Function(c) c.Name = "CRViewer"), Object).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+    End Function
+
+    ' EQUITY > Print All By Manager, SBL > SBL Transaction Listing and UNIT PRICING > U.P. Publish
+    ' Detail: each button's report id finds its wizard record, whose parameters the dialog asks for;
+    ' the values entered go to the report shown.
+    <Theory>
+    <InlineData("crRSBrokerConfirmationAllTran_ByManager", "@DateTo", "@ManagerCode", "MGR01")>
+    <InlineData("CrBoAAAPositionTrn(SBL)", "@DateTo", "@FundCode", "FUND02")>
+    <InlineData("crUPPublishPriceDetail", "@PriceDate", "@FundCode", "FUND01")>
+    Public Sub PreviewButtonShowsItsReportWithTheParametersEntered(ByVal rptId As String, ByVal dateParam As String, ByVal textParam As String, ByVal textValue As String)
+        SignIn()
+        PlaceReportFile(rptId & ".rpt")
+        Dim dialogTitle As String = Nothing
+        Dim shown As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        RunPreview(rptId, Sub(f)
+                              dialogTitle = f.Text
+                              Find(Of DevExpress.XtraEditors.DateEdit)(f, dateParam).DateTime = New Date(2026, 10, 30)
+                              Find(Of DevExpress.XtraEditors.BaseEdit)(f, textParam).EditValue = textValue
+                              Press(f, "btnOK")
+                          End Sub, Sub(uc) shown = ReportShown(uc))
+        Assert.Empty(Messages)
+        Assert.Equal(CStr(AppServer.Store.Table("aaAAARepWizSdf").Select("qRepID = '" & rptId & "'")(0)("RepDesc")), dialogTitle)
+        Assert.EndsWith(rptId & ".rpt", shown.FilePath)
+        Assert.Equal(New Date(2026, 10, 30), CDate(CType(shown.ParameterFields(dateParam).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value))
+        Assert.Equal(textValue, CStr(CType(shown.ParameterFields(textParam).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value))
+    End Sub
+
+    ' Closing the parameter dialog instead of OK cancels: no report is shown. A report id with no
+    ' wizard record says so and shows nothing either.
+    <Fact>
+    Public Sub PreviewShowsNothingWhenTheParametersAreCancelledOrTheReportIsUnknown()
+        SignIn()
+        PlaceReportFile("crUPPublishPriceDetail.rpt")
+        Dim cancelled = RunPreview("crUPPublishPriceDetail", Sub(f) f.Close(), Nothing)
+        Assert.Empty(Messages)
+        Assert.Null(cancelled.Parent)
+        Assert.Null(ReportShown(cancelled))
+        Dim unknown = RunPreview("crNoSuchReport", Nothing, Nothing)
+        Assert.Single(Messages)
+        Assert.Null(ReportShown(unknown))
+    End Sub
+
+    ' The preview's e-mail button: the dialog starts with the report's description as subject,
+    ' refuses to send with no recipient, then mails the report as a PDF through Outlook.
+    <Fact>
+    Public Sub PreviewMailsTheReportAsPdfToTheRecipient()
+        SignIn()
+        PlaceReportFile("crUPPublishPriceDetail.rpt")
+        Dim outbox As String = Microsoft.Office.Interop.Outlook.MailItem.OutboxFolder
+        Dim before As New HashSet(Of String)(If(IO.Directory.Exists(outbox), IO.Directory.GetFiles(outbox), {}))
+        Dim subject As String = Nothing, refused As New List(Of String)
+        RunPreview("crUPPublishPriceDetail", Sub(f) Press(f, "btnOK"),
+                   Sub(uc)
+                       WhenShown(Of ObreRo.FormReportEmailDetails)(Sub(m)
+                                                                      subject = Find(Of DevExpress.XtraEditors.TextEdit)(m, "TxtSubject").Text
+                                                                      Press(m, "BtnSend")
+                                                                      refused.AddRange(Messages)
+                                                                      Find(Of DevExpress.XtraEditors.TextEdit)(m, "TxtTo").Text = "fund.ops@example.com"
+                                                                      Find(Of DevExpress.XtraEditors.TextEdit)(m, "TxtSubject").Text = "UP publish 30 Oct"
+                                                                      Press(m, "BtnSend")
+                                                                  End Sub)
+                       AllControls(uc).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "btnEmail").PerformClick()
+                   End Sub)
+        Assert.Equal("Unit Pricing Publish Detail", subject)
+        Assert.Equal({"Please enter the recipient."}, refused.ToArray())
+        Dim sent = IO.Directory.GetFiles(outbox).Where(Function(p) Not before.Contains(p)).ToArray()
+        Assert.Single(sent)
+        Dim mail As String = IO.File.ReadAllText(sent(0))
+        Assert.Contains("To: fund.ops@example.com", mail)
+        Assert.Contains("Subject: =?utf-8?B?" & Convert.ToBase64String(Text.Encoding.UTF8.GetBytes("UP publish 30 Oct")) & "?=", mail)
+        ' the attachment: the report as a PDF ("%PDF-" in base64)
+        Assert.Contains("filename=""crUPPublishPriceDetail.pdf""", mail)
+        Assert.Contains("JVBERi0", mail)
+    End Sub
+
+    ' REPORT > DX Report Designer: the designer window opens on a new blank report.
+    <Fact>
+    Public Sub DxReportDesignerOpensOnANewBlankReport()
+        SignIn()
+        Dim fmTemp As New ObreRo.FormRRDxReportDesigner()
+        Dim title As String = Nothing
+        OpenDialog(fmTemp, Sub() title = fmTemp.Text)
+        Assert.Empty(Messages)
+        Assert.Equal("Report Designer", title)
+        Assert.NotNull(fmTemp.DesignPanel.Report)
+        Assert.Equal(DevExpress.XtraReports.UserDesigner.ReportState.Opened, fmTemp.DesignPanel.ReportState)
+    End Sub
+
+    ''' <summary>The rows of the print preview window the step opened (closed after reading).</summary>
+    Private Shared Function PreviewRows() As List(Of String)
+        Dim preview As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Text = "Print Preview" AndAlso f.Visible)
+        Dim rows = AllControls(preview).OfType(Of DataGridView)().First().Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)))).ToList()
+        preview.Close()
+        Return rows
+    End Function
+
+    ' PORTFOLIO > User Status Report: the type chosen lists its users (name joined, last login in SQL
+    ' Server's style 22) in a print preview; with no type chosen nothing is previewed.
+    <Fact>
+    Public Sub UserStatusReportPreviewsTheUsersOfTheTypeChosen()
+        SignIn()
+        Dim frm As New ObreRo.FormUserStatusReport
+        Dim locked As List(Of String) = Nothing, active As List(Of String) = Nothing, previewsBefore As Integer = 0, previewsNoType As Integer = 0
+        OpenDialog(frm, Sub()
+                            previewsBefore = Application.OpenForms.Cast(Of Form)().Count(Function(f) f.Text = "Print Preview")
+                            Press(frm, "BtnPrintPreview")
+                            previewsNoType = Application.OpenForms.Cast(Of Form)().Count(Function(f) f.Text = "Print Preview")
+                            Find(Of DevExpress.XtraEditors.ComboBoxEdit)(frm, "CmbReportTypes").SelectedIndex = 2
+                            Press(frm, "BtnPrintPreview")
+                            locked = PreviewRows()
+                            Find(Of DevExpress.XtraEditors.ComboBoxEdit)(frm, "CmbReportTypes").SelectedIndex = 0
+                            Press(frm, "BtnPrintPreview")
+                            active = PreviewRows()
+                        End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(previewsBefore, previewsNoType)
+        Assert.Contains("lockeduser|Locked User|0123456789|12/01/26 09:00:00 AM|12/01/2026", locked)
+        Assert.Equal("Locked Users Report", locked(0).Split("|"c)(0))
+        Assert.DoesNotContain(locked, Function(r) r.StartsWith("admin|"))
+        ' (the last login of a user who signed in during the run is that moment's)
+        Assert.Contains("lockeduser|Locked User|0123456789|12/01/26 09:00:00 AM|12/01/2026", active)
+        Assert.Contains(active, Function(r) r.StartsWith("admin|System Administrator|0123456789|") AndAlso r.EndsWith("|12/01/2026"))
+        Assert.DoesNotContain(active, Function(r) r.StartsWith("inactiveuser|"))
+    End Sub
+
+    ''' <summary>Lets the window run until the condition holds (an asynchronous call's answer), at most 10 s.</summary>
+    Private Shared Sub WaitUntil(ByVal condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        While Not condition() AndAlso Date.Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+    End Sub
+
+    Private Shared Function Linked(ByVal report As String) As String()
+        Return AppServer.Store.Table("aaAAARptDataDependencyList").Select("qRptName = '" & report & "'").Select(Function(r) CStr(r("sp_Name"))).OrderBy(Function(x) x).ToArray()
+    End Function
+
+    ' REPORT > Report Data Dependency Track: a report's procedures are recorded one by one, listed
+    ' when the report is chosen again, and one removed; the list then shows the other only.
+    <Fact>
+    Public Sub DependencyTrackRecordsListsAndRemovesTheProceduresOfAReport()
+        SignIn()
+        Dim report As String = "crDep" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim frmMgr As New ObreRo.FormRRRptDependencyCheck
+        Dim listedBoth As List(Of String) = Nothing, listedOne As List(Of String) = Nothing, chosenOne As List(Of String) = Nothing
+        OpenDialog(frmMgr, Sub()
+                               Dim cmbRpt = Find(Of FendarenControls.FendarenLookUpEdit)(frmMgr, "cmbRpt")
+                               Dim cmbSP = Find(Of FendarenControls.FendarenLookUpEdit)(frmMgr, "cmbSP")
+                               Dim grd = Find(Of DevExpress.XtraGrid.GridControl)(frmMgr, "grd")
+                               For Each sp As String In {"spRptHolding", "spRptCashFlow"}
+                                   cmbRpt.SetMyValue(report)
+                                   cmbSP.SetMyValue(sp)
+                                   Press(frmMgr, "btnSave")
+                                   WaitUntil(Function() Linked(report).Contains(sp))
+                               Next
+                               cmbRpt.SetMyValue(Nothing)
+                               cmbRpt.SetMyValue(report)
+                               listedBoth = ListedIn(grd, "sp_Name")
+                               cmbSP.SetMyValue("spRptHolding")
+                               chosenOne = ListedIn(grd, "sp_Name")
+                               Press(frmMgr, "btnDelete")
+                               WaitUntil(Function() Not Linked(report).Contains("spRptHolding"))
+                               cmbRpt.SetMyValue(Nothing)
+                               cmbRpt.SetMyValue(report)
+                               listedOne = ListedIn(grd, "sp_Name")
+                           End Sub)
+        Assert.Equal(3, Messages.Count)
+        Assert.Equal({"spRptCashFlow", "spRptHolding"}, listedBoth.OrderBy(Function(x) x).ToArray())
+        Assert.Equal({"spRptHolding"}, chosenOne.ToArray())
+        Assert.Equal({"spRptCashFlow"}, listedOne.ToArray())
+        Assert.Equal({"spRptCashFlow"}, Linked(report))
+    End Sub
+
+    ' REPORT > Report Wizard: an Excel report typed under a new id is recorded with the file picked
+    ' (copied into the report folder); saving it without a description is refused.
+    <Fact>
+    Public Sub ReportWizardRecordsANewExcelReportUnderTheIdTyped()
+        SignIn()
+        Dim rptId As String = "xlWiz" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim picked As String = IO.Path.Combine(IO.Path.GetTempPath(), rptId & ".xlsx")
+        IO.File.WriteAllText(picked, "")
+        Dim FormUser As New ObreRo.FormRRURWizard
+        Dim refused As New List(Of String), storedEarly As Integer = -1
+        OpenDialog(FormUser, Sub()
+                                 Find(Of DevExpress.XtraEditors.RadioGroup)(FormUser, "RGRptType").EditValue = "EX"
+                                 Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(FormUser, "WizUR")
+                                 AllControls(wizard).OfType(Of Button)().First(Function(b) b.Visible AndAlso b.Text = wizard.NextText).PerformClick()
+                                 Dim page = Find(Of ObreRo.UCRRWizard)(FormUser, "UCRRWizard")
+                                 Dim cmbRptID = Find(Of FendarenControls.FendarenLookUpEdit)(page, "CmbRptID")
+                                 cmbRptID.Focus()
+                                 cmbRptID.Text = rptId
+                                 Answers.Enqueue(DialogResult.Yes)
+                                 Find(Of Control)(page, "TxtEditReportDes").Focus()
+                                 Application.DoEvents()
+                                 ChooseFile(picked)
+                                 Dim pathEdit = Find(Of DevExpress.XtraEditors.ButtonEdit)(page, "BtnEditReportPath")
+                                 pathEdit.PerformClick(pathEdit.Properties.Buttons(0))
+                                 Find(Of DevExpress.XtraEditors.TextEdit)(page, "TxtEditReportDes").Text = ""
+                                 Dim shownBefore As Integer = Messages.Count
+                                 Press(page, "BtnSave")
+                                 refused.AddRange(Messages.Skip(shownBefore))
+                                 storedEarly = AppServer.Store.Table("aaAAARepWizSdf").Select("qRepID = '" & rptId & "'").Length
+                                 Find(Of DevExpress.XtraEditors.TextEdit)(page, "TxtEditReportDes").Text = "Wizard Excel Report"
+                                 Press(page, "BtnSave")
+                             End Sub)
+        Assert.Single(refused)
+        Assert.Equal(0, storedEarly)
+        Dim saved = AppServer.Store.Table("aaAAARepWizSdf").Select("qRepID = '" & rptId & "'")
+        Assert.Single(saved)
+        Assert.Equal("Wizard Excel Report", CStr(saved(0)("RepDesc")))
+        Assert.Equal(rptId & ".xlsx", CStr(saved(0)("RptPath")))
+        Assert.Equal("admin", CStr(saved(0)("KeyInBy")))
+        Assert.True(IO.File.Exists(FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & rptId & ".xlsx"))
+    End Sub
+End Class

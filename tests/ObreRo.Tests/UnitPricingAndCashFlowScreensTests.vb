@@ -1,0 +1,245 @@
+' The unit pricing and cash flow screens of the ribbon (settlement date change, unit pricing input limit, export file,
+' third party upload file, settled maturity adjustment, omnibus placement, cash flow details), created
+' as their ribbon handlers create them, against the application server stand-in.
+Public Class UnitPricingAndCashFlowScreensTests
+
+    Private Shared Function StoreRow(ByVal table As String, ByVal filter As String) As DataRow
+        Return AppServer.Store.Table(table).Select(filter).Single()
+    End Function
+
+    ''' <summary>The handle of the row the grid shows (in its own order) holding that value.</summary>
+    Private Shared Function RowOf(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal column As String, ByVal value As String) As Integer
+        Return Enumerable.Range(0, view.RowCount).First(Function(i) Convert.ToString(view.GetRowCellValue(i, column)) = value)
+    End Function
+
+    ' UNIT PRICING > Settlement Date Change: Show lists the unsettled settlements traded on or after the
+    ' date; a ticked row is saved with the date typed in its row, or with the one bulk date; a fund with
+    ' none is told so.
+    <Fact>
+    Public Sub SettlementDateChangeSavesTheRowDateAndTheBulkDate()
+        SignIn()
+        Dim UC As New ObreRo.UcRUPChgSettDt
+        Dim listed As List(Of String) = Nothing
+        OpenTab(UC, "Settlement Date Change", Sub()
+                                                  UC.dtpTradeSettleDate.DateTime = New Date(2026, 11, 1)
+                                                  Press(UC, "BtnShow")
+                                                  listed = ListedIn(UC.grdChgSettDt, "SettleID")
+                                                  Dim row As Integer = RowOf(UC.GridView1, "SettleID", "S5DSET01")
+                                                  UC.GridView1.SetRowCellValue(row, "PayDate", New Date(2026, 11, 10))
+                                                  UC.GridView1.SetRowCellValue(row, "Select", True)
+                                                  Press(UC, "btnSave")
+                                                  ' again, one bulk date for the ticked row
+                                                  UC.dtpTradeSettleDate.DateTime = New Date(2026, 11, 1)
+                                                  Press(UC, "BtnShow")
+                                                  UC.chkBulkChange.Checked = True
+                                                  UC.dtpBulkSettleDate.EditValue = New Date(2031, 1, 7)
+                                                  UC.GridView1.SetRowCellValue(RowOf(UC.GridView1, "SettleID", "S5DSET02"), "Select", True)
+                                                  Press(UC, "btnSave")
+                                                  UC.CmbFundCode.EditValue = "FUND03"
+                                                  UC.dtpTradeSettleDate.DateTime = New Date(2026, 11, 1)
+                                                  Press(UC, "BtnShow")
+                                              End Sub)
+        Assert.Equal({"S5DSET01", "S5DSET02"}, listed.OrderBy(Function(x) x).ToArray())
+        Assert.Equal(New Date(2026, 11, 10), CDate(StoreRow("spChangeSettlementDate", "SettleID = 'S5DSET01'")("PayDate")))
+        Assert.Equal(New Date(2031, 1, 7), CDate(StoreRow("spChangeSettlementDate", "SettleID = 'S5DSET02'")("PayDate")))
+        Assert.Equal(2, Messages.Where(Function(m) m = MainMdl.MYLanguage.Str_SettlementDateUpdated).Count())
+        Assert.Equal(MainMdl.MYLanguage.Str_NoRecordFound, Messages.Last())
+    End Sub
+
+    ' UNIT PRICING > U.P. Input Limit: Input opens the limit entry; without a fund it is refused and
+    ' stays open, with one the limit row is saved.
+    <Fact>
+    Public Sub UnitInputLimitIsSavedFromTheInputDialog()
+        SignIn()
+        Dim UC As New ObreRo.UcRUPUnitInputLimit
+        Dim stayedOpen As Boolean = False
+        OpenTab(UC, "U.P. Input Limit ", Sub()
+                                             UC.dtValueDate.DateTime = New Date(2026, 11, 20)
+                                             WhenShown(Of ObreRo.FormUnitPricingUnitInputRec)(Sub(f)
+                                                                                                  Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsCreated").EditValue = 1000
+                                                                                                  Press(f, "BtnOk")
+                                                                                                  stayedOpen = f.Visible
+                                                                                                  Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFund").SetMyValue("FUND02")
+                                                                                                  Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditDollarCreated").EditValue = 1250
+                                                                                                  Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsRedeem").EditValue = 400
+                                                                                                  Press(f, "BtnOk")
+                                                                                              End Sub)
+                                             Press(UC, "BtnInput")
+                                         End Sub)
+        Assert.True(stayedOpen)
+        Dim saved As DataRow = StoreRow("BoAAAUPricingInputTrnLimit", "qFundCode = 'FUND02'")
+        Assert.Equal(New Date(2026, 11, 20), CDate(saved("qValDate")).Date)
+        Assert.Equal(1000D, CDec(saved("UnitsCreated")))
+        Assert.Equal(1250D, CDec(saved("DollarCreated")))
+        Assert.Equal(400D, CDec(saved("UnitsRedeem")))
+    End Sub
+
+    ' CASH > Settled Maturity Adjustment: Download lists the settled maturities of the trade date as
+    ' magnitudes with their total; an adjusted income replaces the income in the total and, confirmed,
+    ' is saved as the placement's income and settle amount; saving with nothing ticked is refused.
+    <Fact>
+    Public Sub SettledMaturityAdjustmentSavesTheAdjustedIncome()
+        SignIn()
+        Dim UC As New ObreRo.UCRCSettlementAdjForMaturity
+        Dim listed As DataTable = Nothing
+        Dim totalAfterEdit As Decimal
+        OpenTab(UC, "Settled Maturity Adjustment", Sub()
+                                                       Press(UC, "btnSaveAdjustment")
+                                                       UC.dtTradeDate.DateTime = New Date(2026, 11, 30)
+                                                       Press(UC, "btnLoadAll")
+                                                       listed = CType(UC.GridControl1.DataSource, DataTable).Copy()
+                                                       Dim row As Integer = RowOf(UC.GridView1, "qEventTrxID", "S5DMAT01")
+                                                       UC.GridView1.SetRowCellValue(row, "TranIncomeAdj", 2600D)
+                                                       totalAfterEdit = CDec(UC.GridView1.GetRowCellValue(row, "Total"))
+                                                       UC.GridView1.SetRowCellValue(row, "Selection", True)
+                                                       Answers.Enqueue(DialogResult.Yes)
+                                                       Press(UC, "btnSaveAdjustment")
+                                                   End Sub)
+        Assert.Equal(MainMdl.MYLanguage.Str_NoRowSelectedContent, Messages.First())
+        Assert.Equal({"S5DMAT01", "S5DMAT02"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qEventTrxID"))).OrderBy(Function(x) x).ToArray())
+        Assert.Equal(102500D, CDec(listed.Select("qEventTrxID = 'S5DMAT01'")(0)("Total")))
+        Assert.Equal(51200D, CDec(listed.Select("qEventTrxID = 'S5DMAT02'")(0)("Total")))
+        Assert.Equal(102600D, totalAfterEdit)
+        Dim saved As DataRow = StoreRow("BoAAAPositionTrn", "qEventTrxID = 'S5DMAT01'")
+        Assert.Equal(-2600D, CDec(saved("TranIncome")))
+        Assert.Equal(102600D, CDec(saved("SCNetProceed")))
+        Assert.Contains(Messages, Function(m) m.StartsWith(MainMdl.MYLanguage.Str_MsgTotal & "1"))
+    End Sub
+
+    ' CASH > Cash Flow Details (every company but "NM"): the funds of the global currency are listed
+    ' with their cash available; an added cash amount recomputes it, and saved, is listed again.
+    <Fact>
+    Public Sub CashFlowDetailsRecomputesCashAvailableAndSavesIt()
+        SignIn()
+        Dim UC As New ObreRo.UCRCFundBankDetails
+        Dim opened As DataTable = Nothing
+        Dim afterEdit As Decimal
+        Dim reloaded As DataTable = Nothing
+        OpenTab(UC, "Cash Flow Details", Sub()
+                                             opened = CType(UC.GCBank.DataSource, DataTable).Copy()
+                                             Dim row As Integer = RowOf(UC.GvBank, "qFundCode", "FUND04")
+                                             UC.GvBank.SetRowCellValue(row, "AdditionalCash", 1000D)
+                                             afterEdit = CDec(UC.GvBank.GetRowCellValue(row, "CashAvailable"))
+                                             Answers.Enqueue(DialogResult.Yes)
+                                             Answers.Enqueue(DialogResult.Yes)
+                                             Press(UC, "btnSave")
+                                             Press(UC, "btnLoadAll")
+                                             reloaded = CType(UC.GCBank.DataSource, DataTable)
+                                         End Sub)
+        Assert.Empty(Messages.Where(Function(m) m.Contains("Operator")))
+        Assert.Equal({"FUND01", "FUND04"}, opened.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).OrderBy(Function(x) x).ToArray())
+        ' FUND01: saved actual balance 10,000 + inflow 2,500 - outflow 1,000
+        Assert.Equal(11500D, CDec(opened.Select("qFundCode = 'FUND01'")(0)("CashAvailable")))
+        ' FUND04: GL balance 40,000 + 3,000 - 500, then 1,000 added
+        Assert.Equal(42500D, CDec(opened.Select("qFundCode = 'FUND04'")(0)("CashAvailable")))
+        Assert.Equal(43500D, afterEdit)
+        Assert.Equal(1000D, CDec(StoreRow("_FoCshBankDetail", "qFundCode = 'FUND04' AND qCurrencyCode = 'MYR'")("AdditionalCash")))
+        Assert.Equal(43500D, CDec(reloaded.Select("qFundCode = 'FUND04'")(0)("CashAvailable")))
+    End Sub
+
+    ' CASH > Cash Flow Details (company "NM"): the funds are listed and a double-clicked fund shows
+    ' its own cash flows in the drill-down.
+    <Fact>
+    Public Sub NorrotorCashFlowDetailsDrillsDownToTheFundsCashFlows()
+        SignIn()
+        Dim UC As New ObreRo.UCRCFundBankDetailsNorrotor
+        Dim funds As List(Of String) = Nothing
+        Dim drilled As DataTable = Nothing
+        OpenTab(UC, "Cash Flow Details", Sub()
+                                             funds = ListedIn(UC.GCBank, "qFundCode")
+                                             UC.GvBank.FocusedRowHandle = RowOf(UC.GvBank, "qFundCode", "FUND04")
+                                             WhenShown(Of ObreRo.FormRCFundBankDetailsDrillDownNorrotor)(Sub(f) drilled = CType(Find(Of DevExpress.XtraGrid.GridControl)(f, "Grid_Data").DataSource, DataTable))
+                                             DoubleClickGrid(UC.GCBank)
+                                         End Sub)
+        Assert.Contains("FUND01", funds)
+        Assert.Contains("FUND04", funds)
+        Assert.Equal({"FUND04", "FUND04"}, drilled.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).ToArray())
+        Assert.Equal({"Coupon received FD001", "Custodian fee"}, drilled.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Details"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
+    ' CASH > Omnibus Placement: Load lists the payment entity groups and their funds with the funds'
+    ' cash available summed per group; New Group adds a group row.
+    <Fact>
+    Public Sub OmnibusPlacementListsGroupsWithTheirFundsCash()
+        SignIn()
+        Dim UC As New ObreRo.UCRCOmnibusPlacement
+        Dim groups As DataTable = Nothing
+        Dim funds As List(Of String) = Nothing
+        Dim groupsAfterNew As Integer
+        OpenTab(UC, "Omnibus Placement", Sub()
+                                             Press(UC, "btnLoadAll")
+                                             groups = CType(UC.gcGroup.DataSource, DataTable).Copy()
+                                             funds = ListedIn(UC.gcDetail, "qFundCode")
+                                             Press(UC, "btnNewGroup")
+                                             groupsAfterNew = CType(UC.gcGroup.DataSource, DataTable).Rows.Count
+                                         End Sub)
+        Assert.Equal({"PE01", "PE02", "PE03"}, groups.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PaymentEntity"))).OrderBy(Function(x) x).ToArray())
+        Assert.Contains("FUND01", funds)
+        Assert.Contains("FUND02", funds)
+        ' PE01 holds FUND01 (cash 1) and FUND02 (cash 2)
+        Assert.Equal(3D, CDec(groups.Select("PaymentEntity = 'PE01'")(0)("TotalCashAvailable")))
+        Assert.Equal(groups.Rows.Count + 1, groupsAfterNew)
+    End Sub
+
+    ' REPORT > Third Party Upload File: the chosen procedure's parameters are asked for; without a
+    ' folder the export is refused, with one the file is written there, named from the parameters.
+    <Fact>
+    Public Sub ThirdPartyUploadFileIsWrittenToTheChosenFolder()
+        SignIn()
+        Dim folder As String = "/tmp/ObreRoUpload-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        IO.Directory.CreateDirectory(folder)
+        Dim frm As New ObreRo.Form3rdUploadFileGeneration
+        Dim refusedFiles As Integer = -1
+        OpenDialog(frm, Sub()
+                            frm.cmbProcName.SetMyValue("S5DFundFile")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(frm, "@Ccy").SetMyValue("USD")
+                            frm.CmbPath.EditValue = ""
+                            Press(frm, "BtnExport")
+                            refusedFiles = IO.Directory.GetFiles(folder).Length
+                            frm.CmbPath.EditValue = folder
+                            Press(frm, "BtnExport")
+                        End Sub)
+        Assert.Equal(0, refusedFiles)
+        Assert.True(IO.File.Exists(IO.Path.Combine(folder, "FUNDLIST USD.csv")))
+        Assert.Contains(Messages, Function(m) m.StartsWith("(FUNDLIST USD) " & MainMdl.MYLanguage.Str_ExportSuccess))
+    End Sub
+
+    ' UNIT PRICING > Export File: Generate Excel File lays the day's unit prices out in fund order under
+    ' the template's headings (a leading zero fund prefix kept as text, N/A distribution left blank);
+    ' the FMS file leaves the distribution heading out.
+    <Fact>
+    Public Sub ExportFileGeneratesThePriceWorkbookOfTheDay()
+        SignIn()
+        Dim UC As New ObreRo.UcRUPExportFile
+        Dim shown As String = IO.Path.Combine(Microsoft.Office.Interop.Excel.Application.ShownFolder, "Book1.xlsx")
+        Dim excelRows As New List(Of String), fmsHeading As String = Nothing
+        Dim readSheet = Function() As List(Of String)
+                            Dim app As New Microsoft.Office.Interop.Excel.Application
+                            Dim book = app.Workbooks.Open(shown)
+                            Dim sheet = book.Worksheets(1)
+                            Dim rows = Enumerable.Range(1, 3).Select(Function(r) String.Join(";", Enumerable.Range(1, 4).Select(Function(c) Convert.ToString(sheet.Cells(r, c).Value)))).ToList()
+                            book.Close(False)
+                            app.Quit()
+                            Return rows
+                        End Function
+        OpenTab(UC, "Export File", Sub()
+                                       UC.txtType.SelectedIndex = 2
+                                       UC.dtpExcelDate.DateTime = New Date(2026, 11, 25)
+                                       IO.File.Delete(shown)
+                                       Press(UC, "BtnGenerateExcel")
+                                       Application.DoEvents()
+                                       excelRows = readSheet()
+                                       UC.txtType.SelectedIndex = 1
+                                       UC.dtpExcelDate.DateTime = New Date(2026, 11, 25)
+                                       IO.File.Delete(shown)
+                                       Press(UC, "BtnGenerateFMS")
+                                       Application.DoEvents()
+                                       fmsHeading = readSheet()(0)
+                                   End Sub)
+        Assert.Equal("FUND_CODE;NAV;VALDT;DistriStatus", excelRows(0))
+        Assert.Equal("AB;0.9876;25/11/2026;CD", excelRows(1))
+        Assert.Equal("012;1.2345;25/11/2026; ", excelRows(2))
+        Assert.Equal("FUND_CODE;NAV;VALDT;", fmsHeading)
+    End Sub
+
+End Class

@@ -1,0 +1,323 @@
+Imports ClosedXML.Excel
+
+' The UTF screens opened by the ribbon handlers of FormOnePortFolioMain.5.vb and .9.vb, created as
+' those handlers create them, against the application server stand-in.
+Public Class UtfScreensTests
+
+    Private Shared Sub Shot(ByVal name As String)
+        Application.DoEvents()
+        Diagnostics.Process.Start("import", "-window root /tmp/s5g-" & name & ".png").WaitForExit()
+    End Sub
+
+    Private Shared Function StoreRows(ByVal table As String, ByVal filter As String) As DataRow()
+        Return AppServer.Store.Table(table).Select(filter)
+    End Function
+
+    ' UTF > UT Order Confirmation: the report opens on load, with the company, the user and the
+    ' signatories as its positional parameters.
+    <Fact>
+    Public Sub OrderConfirmationShowsItsReportForTheSignedInUser()
+        SignIn()
+        Dim UC As New ObreRo.UcUTOrderConfirmation()
+        Dim shown As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        OpenTab(UC, "UT Order Confirmation", Sub()
+                                                 Shot("UcUTOrderConfirmation")
+                                                 shown = CType(CType(AllControls(UC).First(Function(c) c.Name = "CrystalReportViewer"), Object).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                             End Sub)
+        Assert.Empty(Messages)
+        Assert.EndsWith("CrUTOrderConfirmation.rpt", shown.FilePath)
+        Dim values = Enumerable.Range(0, shown.ParameterFields.Count).Select(Function(i) CStr(CType(shown.ParameterFields(i).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value)).ToArray()
+        Assert.Equal({"%%", "admin", "admin", "Prepare Title", "Authorised Department"}, {values(1), values(2), values(5), values(6), values(10)})
+    End Sub
+
+    ' UTF > Batch Process: a group whose process date is past the business date stops with a
+    ' message and runs nothing; the next group runs the scripts of the UTF sequence and, confirmed,
+    ' moves on to the next working day.
+    <Fact>
+    Public Sub BatchProcessRunsTheScriptsAndMovesTheGroupToTheNextDay()
+        SignIn()
+        Dim ucUTFBatch As New ObreRo.UcUTFBatchProcess
+        Dim stopped As String() = Nothing, pendingAfterStop As Integer = -1, shownDate As String = Nothing
+        Dim confirmed As String() = Nothing, dateAfter As String = Nothing
+        OpenTab(ucUTFBatch, "UTF Batch Processing", Sub()
+                                                        Dim grp = Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFBatch, "CmbUTFProcessGrp")
+                                                        grp.SetMyValue("UTFG5B")
+                                                        Press(ucUTFBatch, "BtnRun")
+                                                        stopped = Messages.ToArray()
+                                                        pendingAfterStop = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(ucUTFBatch, "GridSeq"), "Col_Completed").Where(Function(v) v = "False").Count()
+                                                        grp.SetMyValue("UTFG5A")
+                                                        shownDate = Find(Of Control)(ucUTFBatch, "lblProcessDate").Text
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(ucUTFBatch, "BtnRun")
+                                                        Shot("UcUTFBatchProcess")
+                                                        confirmed = Messages.ToArray()
+                                                        dateAfter = Find(Of Control)(ucUTFBatch, "lblProcessDate").Text
+                                                    End Sub)
+        Assert.Single(stopped)
+        Assert.StartsWith("UTF Process Date is Greater", stopped(0))
+        Assert.True(pendingAfterStop >= 3)
+        Assert.Equal("19-Nov-2026", shownDate)
+        Assert.Equal(2, confirmed.Length)
+        Assert.StartsWith("Confirm UTF Process Completed for UTF Process Group : UTFG5A (19-Nov-2026)?", confirmed(1))
+        Assert.Equal("20-Nov-2026", dateAfter)
+        Assert.Equal(New Date(2026, 11, 20), CDate(StoreRows("BoUTFProcessGrpSdf", "qUTFProcessGrpID = 'UTFG5A'")(0)("ProcessDate")))
+        Assert.Equal(New Date(2027, 3, 1), CDate(StoreRows("BoUTFProcessGrpSdf", "qUTFProcessGrpID = 'UTFG5B'")(0)("ProcessDate")))
+    End Sub
+
+    ' UTF > Integration Process: List without a process group loads nothing; with one it lists the
+    ' group's creations and redemptions of the value dates chosen, which Send uploads.
+    <Fact>
+    Public Sub IntegrationProcessListsTheGroupsCreationsAndRedemptionsAndSendsThem()
+        SignIn()
+        Dim UCStockPrice As New ObreRo.UcUTFIntegrationProcess
+        Dim withoutGroup As Object = "unset", listed As List(Of String) = Nothing, sent As String() = Nothing
+        OpenTab(UCStockPrice, "UTF Integration Process Screen", Sub()
+                                                                    Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(UCStockPrice, "gcOP")
+                                                                    Find(Of DevExpress.XtraEditors.DateEdit)(UCStockPrice, "dtpStartDate").DateTime = New Date(2026, 11, 16)
+                                                                    Find(Of DevExpress.XtraEditors.DateEdit)(UCStockPrice, "dtpEndDate").DateTime = New Date(2026, 11, 18)
+                                                                    Press(UCStockPrice, "btnList")
+                                                                    withoutGroup = grid.DataSource
+                                                                    Find(Of FendarenControls.FendarenLookUpEdit)(UCStockPrice, "CmbUTFProcessGrp").SetMyValue("UTFG5A")
+                                                                    Press(UCStockPrice, "btnList")
+                                                                    listed = ListedIn(grid, "AltUTFCode")
+                                                                    Shot("UcUTFIntegrationProcess")
+                                                                    Messages.Clear()
+                                                                    Press(UCStockPrice, "BtnSend")
+                                                                    sent = Messages.ToArray()
+                                                                End Sub)
+        Assert.Null(withoutGroup)
+        Assert.Equal({"GRW5", "INC5"}, listed.OrderBy(Function(x) x).ToArray())
+        Assert.Equal({"Data Uploaded to OnePortfolio!"}, sent)
+    End Sub
+
+    ' UTF > Process Sequence: the scripts can't be changed until Ctrl+S unlocks them; then a script
+    ' added and moved up one place is saved as the UTF sequence.
+    <Fact>
+    Public Sub ProcessSequenceAddsAScriptMovesItUpAndSavesTheOrder()
+        SignIn()
+        Dim frmSeq As New ObreRo.FormSDFProcessSequence
+        Dim lockedCount As Integer = -1, addedCount As Integer = -1
+        OpenDialog(frmSeq, Sub()
+                               Dim cmb = Find(Of DevExpress.XtraEditors.ComboBoxEdit)(frmSeq, "cmbProcessTypeID")
+                               cmb.SelectedIndex = 0
+                               Dim selected = Find(Of DevExpress.XtraGrid.GridControl)(frmSeq, "gcScriptListSelected")
+                               Press(frmSeq, "btnAdd")
+                               lockedCount = ListedIn(selected, "qScriptID").Count
+                               GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cmb, {New KeyEventArgs(Keys.Control Or Keys.S)})
+                               Press(frmSeq, "btnAdd")
+                               addedCount = ListedIn(selected, "qScriptID").Count
+                               Dim gv = CType(selected.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                               gv.FocusedRowHandle = addedCount - 1
+                               Press(frmSeq, "btnUp")
+                               Shot("FormSDFProcessSequence")
+                               Press(frmSeq, "btnSave")
+                           End Sub)
+        Assert.Equal({"Record Saved"}, Messages.ToArray())
+        Assert.Equal(lockedCount + 1, addedCount)
+        Dim seqOf = Function(id As String) CInt(StoreRows("BoUTFProcessSequenceSdf", "qScriptID = '" & id & "'")(0)("Sequence"))
+        Assert.Equal(addedCount - 1, seqOf("UTFDISTRIBUTION"))
+        Assert.Equal(addedCount, seqOf("UTFBATCHPROCESSING"))
+        Assert.Equal(1, seqOf("UTFROLLTB"))
+    End Sub
+
+    ' PORTFOLIO > Generate RSP: the IMER sheet's rows are uploaded once each (a repeated payment
+    ' reference and a row with no batch are left out); a sheet with no rows uploads nothing.
+    <Fact>
+    Public Sub RspUploadsTheImerSheetsRowsOnceEach()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "s5g-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim refNo As String = "PR5" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim emptyFile As String = IO.Path.Combine(folder, "empty.xlsx"), goodFile As String = IO.Path.Combine(folder, "imer.xlsx")
+        For Each file As String In {emptyFile, goodFile}
+            Using book As New XLWorkbook()
+                Dim sheet = book.AddWorksheet("eMandate Report Template")
+                sheet.Cell(1, 8).Value = "eMandate report"
+                sheet.Cell(2, 8).Value = "Date Scanned"
+                If file = goodFile Then
+                    Dim rows = {({"b5a", "S01", "Seller", "Bank A", refNo & "1", "Tan Ah Kow", "1234", "2026-11-02", "2026-11-03", "2026-11-04", "Approved", "00", "2"}),
+                                ({"B5A", "S01", "Seller", "Bank A", refNo & "2", "Siti Aminah", "5678", "2026-11-03", "2026-11-04", "2026-11-05", "Approved", "00", "2"}),
+                                ({"B5A", "S01", "Seller", "Bank A", refNo & "1", "Tan Ah Kow", "1234", "2026-11-04", "2026-11-05", "2026-11-06", "Approved", "00", "2"}),
+                                ({"", "S01", "Seller", "Bank A", refNo & "3", "No Batch", "9999", "2026-11-05", "2026-11-06", "2026-11-09", "Rejected", "51", "2"})}
+                    For r As Integer = 0 To rows.Length - 1
+                        For c As Integer = 0 To 12
+                            sheet.Cell(r + 3, c + 1).Value = rows(r)(c)
+                        Next
+                    Next
+                End If
+                book.SaveAs(file)
+            End Using
+        Next
+        SignIn()
+        Dim ucRSPSdf As New ObreRo.UcUTFRSPSdf
+        Dim first As String() = Nothing
+        OpenTab(ucRSPSdf, "Generate RSP", Sub()
+                                              Shot("UcUTFRSPSdf")
+                                              ChooseFile(emptyFile)
+                                              Press(ucRSPSdf, "btnBatchUpload")
+                                              first = Messages.ToArray()
+                                              Messages.Clear()
+                                              ChooseFile(goodFile)
+                                              Press(ucRSPSdf, "btnBatchUpload")
+                                          End Sub)
+        Assert.Equal({"No valid records found in Excel file."}, first)
+        Assert.Equal({"2 records uploaded."}, Messages.ToArray())
+        Dim saved = StoreRows("dtIMERUpload", "PaymentRefNo LIKE '" & refNo & "*'")
+        Assert.Equal({"Siti Aminah", "Tan Ah Kow"}, saved.Select(Function(r) CStr(r("AccHolderName"))).OrderBy(Function(x) x).ToArray())
+        Assert.All(saved, Sub(r) Assert.Equal("B5A", CStr(r("BatchID"))))
+    End Sub
+
+    ' UTF > UTF Entry: an order with no amount or units is refused; a purchase of a stock for a fund
+    ' through an agent takes its charges, is added to the list and saved, and is listed again.
+    <Fact>
+    Public Sub UtfEntryAddsAPurchaseWithItsChargesAndSavesIt()
+        SignIn()
+        Dim UC As New ObreRo.UcUTFEntry()
+        Dim refused As String() = Nothing, chargeCode As String = Nothing, saved As String() = Nothing
+        Dim tradeDate As Object = Nothing, relisted As List(Of String) = Nothing
+        Dim reference As String = "REF5-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        OpenTab(UC, "UTF Entry", Sub()
+                                     tradeDate = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpTradeDate").EditValue
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("UTF5GRW")
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbAccountCode").SetMyValue("FUND01")
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbAgentCode").SetMyValue("AGT5")
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbCampaignCode").SetMyValue("N/A")
+                                     Messages.Clear()
+                                     Press(UC, "btnAddToGrid")
+                                     refused = Messages.ToArray()
+                                     Messages.Clear()
+                                     Find(Of DevExpress.XtraEditors.CalcEdit)(UC, "calcProceed").EditValue = 5000D
+                                     Find(Of DevExpress.XtraEditors.TextEdit)(UC, "txtReferenceId").EditValue = reference
+                                     Press(UC, "btnRefresh")
+                                     chargeCode = Find(Of DevExpress.XtraEditors.TextEdit)(UC, "txtChargeCode").Text
+                                     Press(UC, "btnAddToGrid")
+                                     Shot("UcUTFEntry")
+                                     Press(UC, "btnSave")
+                                     saved = Messages.ToArray()
+                                     relisted = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcOrderList"), "ThirdPartyRefId")
+                                 End Sub)
+        Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), CDate(tradeDate))
+        Assert.Equal({"Both order amount and order units cannot be zero!"}, refused)
+        Assert.Equal("CHG5", chargeCode)
+        Assert.Equal({"Data Successfully Saved."}, saved)
+        Dim row = StoreRows("FoUTFPositionTrn", "ThirdPartyRefId = '" & reference & "'").Single()
+        Assert.Equal("UP", CStr(row("qTrnCode")))
+        Assert.Equal("FUND01", CStr(row("qFundCode")))
+        Assert.Equal(5000D, CDec(row("GrossProceed")))
+        Assert.Equal(250D, CDec(row("UpfrontCharge")))
+        Assert.Contains(reference, relisted)
+    End Sub
+
+    ' UTF > UTF Matching: the approved order picked from the listing is listed at its day's price;
+    ' a transaction with no units is refused, and once its units are entered both are matched.
+    <Fact>
+    Public Sub UtfMatchingMatchesThePickedOrdersTransactionsOnceTheirUnitsAreSet()
+        SignIn()
+        Dim ucUTFMatch As New ObreRo.UcUTFMatching
+        Dim listed As List(Of String) = Nothing, price As Decimal = 0, refused As String() = Nothing
+        OpenTab(ucUTFMatch, "UTF Matching", Sub()
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFMatch, "cmbCPCode").SetMyValue("FH5")
+                                                WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
+                                                                                             Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
+                                                                                             CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf("UTFM5-01")
+                                                                                             Press(f, "btnEdit")
+                                                                                         End Sub)
+                                                Press(ucUTFMatch, "btnSearch")
+                                                Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(ucUTFMatch, "Grid_Data")
+                                                listed = ListedIn(grid, "qUTFTrnID")
+                                                price = Find(Of DevExpress.XtraEditors.CalcEdit)(ucUTFMatch, "calcFinalPrice").Value
+                                                Press(ucUTFMatch, "BtnSave")
+                                                refused = Messages.ToArray()
+                                                Messages.Clear()
+                                                Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                gv.FocusedRowHandle = listed.IndexOf("UTFM5T2")
+                                                gv.SetRowCellValue(gv.FocusedRowHandle, gv.Columns("TranUnit"), 1000D)
+                                                gv.SelectAll()
+                                                Shot("UcUTFMatching")
+                                                Press(ucUTFMatch, "BtnSave")
+                                            End Sub)
+        Assert.Equal({"UTFM5T1", "UTFM5T2"}, listed.OrderBy(Function(x) x).ToArray())
+        Assert.Equal(0.5D, price)
+        Assert.Equal({"Unit / Amount cannot be zero. Please check highlighted rows."}, refused)
+        Assert.Equal({"Saved!"}, Messages.ToArray())
+        Dim matched = StoreRows("FoUTFPositionTrn", "qUTFOrderID = 'UTFM5-01'")
+        Assert.All(matched, Sub(r) Assert.Equal("F", CStr(r("Uploaded"))))
+        Assert.Equal(1000D, CDec(matched.Single(Function(r) CStr(r("qUTFTrnID")) = "UTFM5T2")("TranUnit")))
+    End Sub
+
+    ' UTF > UTF Matching Edit: the matched order picked from the listing is listed; Save with no row
+    ' chosen asks for one; a new price overriding the grid's works out the units, which are saved.
+    <Fact>
+    Public Sub UtfMatchingEditRepricesTheMatchedOrderAndSavesTheUnits()
+        SignIn()
+        Dim ucUTFMatchEdit As New ObreRo.UcUTFMatchingEdit
+        Dim listed As List(Of String) = Nothing, unselected As String() = Nothing
+        OpenTab(ucUTFMatchEdit, "UTF Matching Edit", Sub()
+                                                         Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFMatchEdit, "cmbCPCode").SetMyValue("FH5E")
+                                                         WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
+                                                                                                      Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
+                                                                                                      CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf("UTFE5-01")
+                                                                                                      Press(f, "btnEdit")
+                                                                                                  End Sub)
+                                                         Press(ucUTFMatchEdit, "btnSearch")
+                                                         Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(ucUTFMatchEdit, "Grid_Data")
+                                                         listed = ListedIn(grid, "qUTFTrnID")
+                                                         Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                         gv.ClearSelection()
+                                                         Press(ucUTFMatchEdit, "BtnSave")
+                                                         unselected = Messages.ToArray()
+                                                         Messages.Clear()
+                                                         Dim price = Find(Of DevExpress.XtraEditors.CalcEdit)(ucUTFMatchEdit, "calcFinalPrice")
+                                                         price.EditValue = 0.6D
+                                                         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(price, {EventArgs.Empty})
+                                                         gv.SelectAll()
+                                                         Shot("UcUTFMatchingEdit")
+                                                         Press(ucUTFMatchEdit, "BtnSave")
+                                                     End Sub)
+        Assert.Equal({"UTFE5T1"}, listed.ToArray())
+        Assert.Equal({"No Data Selected!"}, unselected)
+        Assert.Equal({"Saved!"}, Messages.ToArray())
+        Dim saved = StoreRows("FoUTFPositionTrn", "qUTFTrnID = 'UTFE5T1'").Single()
+        Assert.Equal(0.6D, CDec(saved("TranPrice")))
+        Assert.Equal(1000D, CDec(saved("TranUnit")))
+        Assert.Equal("UTF5MMF*20261119", CStr(saved("SettleGroup")))
+    End Sub
+
+    ' UTF > UTF Matching Retail: the retail order picked is listed at the stock's price with its
+    ' totals; units finer than the fund's rounding are refused, and once corrected all are matched.
+    <Fact>
+    Public Sub UtfMatchingRetailRefusesUnitsFinerThanTheFundsRoundingThenMatches()
+        SignIn()
+        Dim ucMatchingRetail As New ObreRo.UcUTFMatchingNew
+        Dim listed As List(Of String) = Nothing, price As Decimal = 0, sumUnits As Decimal = 0, refused As String() = Nothing
+        OpenTab(ucMatchingRetail, "UTF Matching Retail", Sub()
+                                                             Find(Of FendarenControls.FendarenLookUpEdit)(ucMatchingRetail, "cmbCPCode").SetMyValue("FH5R")
+                                                             WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
+                                                                                                          Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
+                                                                                                          CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf("UTFR5-01")
+                                                                                                          Press(f, "btnEdit")
+                                                                                                      End Sub)
+                                                             Press(ucMatchingRetail, "btnSearch")
+                                                             Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(ucMatchingRetail, "Grid_Data")
+                                                             listed = ListedIn(grid, "qUTFTrnID")
+                                                             price = Find(Of DevExpress.XtraEditors.CalcEdit)(ucMatchingRetail, "calcFinalPrice").Value
+                                                             sumUnits = Find(Of DevExpress.XtraEditors.CalcEdit)(ucMatchingRetail, "calcSumUnits").Value
+                                                             Press(ucMatchingRetail, "BtnSave")
+                                                             refused = Messages.ToArray()
+                                                             Messages.Clear()
+                                                             Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                             gv.FocusedRowHandle = listed.IndexOf("UTFR5T1")
+                                                             gv.SetRowCellValue(gv.FocusedRowHandle, gv.Columns("TranUnit"), 300.12D)
+                                                             Shot("UcUTFMatchingNew")
+                                                             Press(ucMatchingRetail, "BtnSave")
+                                                         End Sub)
+        Assert.Equal({"UTFR5T1", "UTFR5T2"}, listed.OrderBy(Function(x) x).ToArray())
+        Assert.Equal(0.8D, price)
+        Assert.Equal(800.125D, sumUnits)
+        Assert.Equal({"Unit decimal places cannot exceed the fund unit rounding setting. Please check highlighted rows."}, refused)
+        Assert.Equal({"Saved!"}, Messages.ToArray())
+        Dim matched = StoreRows("FoUTFPositionTrn", "qUTFOrderID = 'UTFR5-01'")
+        Assert.All(matched, Sub(r) Assert.Equal("F", CStr(r("Uploaded"))))
+        Assert.Equal(300.12D, CDec(matched.Single(Function(r) CStr(r("qUTFTrnID")) = "UTFR5T1")("TranUnit")))
+    End Sub
+
+End Class
