@@ -55,6 +55,7 @@ Partial Public Class UcRSOrderSingleFund
             Else
                 LblDailyTransactionLimit.Visible = True
                 TxtDailyTranLimit.Visible = True
+                TxtDailyTranLimit.Text = DT(0).TransactionLimit
             End If
 
             ' A negative limit is shown in white on orange-red.

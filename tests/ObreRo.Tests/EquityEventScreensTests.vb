@@ -28,24 +28,44 @@ Public Class EquityEventScreensTests
                                                                ' Without a fund the search is refused.
                                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbStockCode").SetMyValue("H19FEQ1")
                                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbCpCode").SetMyValue("BRK07")
-                                                               Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "DtpTradeDate").Text = "13/03/2031"
+                                                               Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "DtpTradeDate").DateTime = New Date(2031, 3, 13)
                                                                Press(_uc, "BtnSearch")
                                                                noFund = EventIds(saleGrid)
                                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbFundCode").SetMyValue("FUND02")
                                                                Press(_uc, "BtnSearch")
                                                                sales = EventIds(saleGrid)
-                                                               Dim dvp = CType(_uc.GetType().GetField("_DvpSearch", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(_uc), DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider)
-                                                               Messages.Add("DBG valid=" & dvp.Validate() & " fund=" & Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbFundCode").Text & " stock=" & Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbStockCode").Text & " cp=" & Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbCpCode").Text & " d=" & Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "DtpTradeDate").DateTime.ToString("s") & " n=" & FendarenServiceRef.FendarenServices.TransactionService.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode("FUND02", "H19FEQ1", "BRK07", New Date(2031, 3, 13), "SS").Rows.Count)
-                                                               If sales.Length > 0 Then Tick(saleGrid, 0, "Select")
+                                                               Tick(saleGrid, 0, "Select")
                                                                purchases = EventIds(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTrnPurchase"))
                                                                locked = Not Find(Of DevExpress.XtraEditors.BaseEdit)(_uc, "CmbFundCode").Enabled
                                                            End Sub)
-        Assert.Equal("", String.Join(" ", Messages))
-        Assert.Equal("", String.Join(",", noFund) & "|" & String.Join(",", sales) & "|" & String.Join(" ", Messages))
+        Assert.Empty(Messages)
+        Assert.Empty(noFund)
         Assert.Equal({"CTS6D01", "CTS6D02"}, sales)
         ' Two working days back from Thursday the 13th: the purchases of the 11th to the 13th, not the one of the 5th.
         Assert.Equal({"CTP6D01", "CTP6D02"}, purchases)
         Assert.True(locked)
+    End Sub
+
+    <Fact>
+    Public Sub CorporateEventSplitListsTheEventsOfTheChosenTransactionCodeFundAndStock()
+        SignIn()
+        Dim _uc As New ObreRo.UcRPCorpEvtSplit
+        Dim noCode As String() = Nothing, dividends As String() = Nothing
+        OpenTab(_uc, "Corporate Event Split", Sub()
+                                                  Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcOriTran")
+                                                  Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpTranDate").DateTime = New Date(2031, 3, 20)
+                                                  ' Without a transaction code the search is refused.
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND02")
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbStockCode").SetMyValue("H19FEQ1")
+                                                  Press(_uc, "btnSearch")
+                                                  noCode = EventIds(grid)
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbTrnCode").SetMyValue("DV")
+                                                  Press(_uc, "btnSearch")
+                                                  dividends = EventIds(grid)
+                                              End Sub)
+        Assert.Empty(Messages)
+        Assert.Empty(noCode)
+        Assert.Equal({"CES6D01", "CES6D02"}, dividends)
     End Sub
 
 End Class

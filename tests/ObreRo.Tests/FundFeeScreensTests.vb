@@ -37,4 +37,38 @@ Public Class FundFeeScreensTests
         Assert.Equal("D", CStr(saved.Single(Function(r) CStr(r("qFeeType")) = feeType)("Frequency")))
     End Sub
 
+    <Fact>
+    Public Sub FundFeeSettingEditsAListedFeeInPlaceOfAddingASecond()
+        SignIn()
+        Dim frmFundAccFee As New ObreRo.FormFundAccrualFee("", False)
+        Dim lockedFeeType As Boolean = True, listed As List(Of String) = Nothing, frequency As String = Nothing
+        OpenDialog(frmFundAccFee, Sub()
+                                      Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(frmFundAccFee, "gcFee")
+                                      Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, "cmbFundCode")
+                                      fund.SetMyValue("FUND03")
+                                      Dim entry As String() = {"cmbFeeType", "CUSTD", "cmbFeeCalcMethod", "P", "cmbBaseValue", "NAV", "cmbSettleCode", "SETTLE01", "cmbCycle", "1", "cmbFrequency", "D", "cmbLeapYrMethod", "365"}
+                                      For i As Integer = 0 To entry.Length - 2 Step 2
+                                          Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, entry(i)).SetMyValue(entry(i + 1))
+                                      Next
+                                      Press(frmFundAccFee, "btnAdd")
+                                      Answers.Enqueue(DialogResult.Yes)
+                                      Press(frmFundAccFee, "btnSave")
+                                      ' The saved fee is listed again and taken up for editing.
+                                      fund.SetMyValue("FUND03")
+                                      DoubleClickGrid(grid)
+                                      lockedFeeType = Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, "cmbFeeType").Enabled
+                                      Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, "cmbFeeCalcMethod").SetMyValue("P")
+                                      Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, "cmbCycle").SetMyValue("1")
+                                      Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, "cmbFrequency").SetMyValue("M")
+                                      Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, "cmbLeapYrMethod").SetMyValue("366")
+                                      Press(frmFundAccFee, "btnAdd")
+                                      listed = ListedIn(grid, "qFeeType")
+                                      frequency = CStr(CType(grid.DataSource, DataTable).Select("qFeeType = 'CUSTD'").Single()("Frequency"))
+                                  End Sub)
+        ' The fee taken up for editing keeps its fee type locked and comes back once, changed.
+        Assert.False(lockedFeeType)
+        Assert.Equal({"CUSTD"}, listed.ToArray())
+        Assert.Equal("M", frequency)
+    End Sub
+
 End Class

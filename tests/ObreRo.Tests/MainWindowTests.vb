@@ -107,6 +107,15 @@ Public Class MainWindowTests
         Assert.True(main.IsDisposed OrElse Not main.Visible)
     End Sub
 
+    ' Help hands the manual's address to the help viewer (under Mono, with none installed, its own
+    ' message names the address it was given).
+    <Fact>
+    Public Sub HelpHandsTheManualsAddressToTheHelpViewer()
+        Dim main = StartMainWindow()
+        RunMainWindow(main, Sub() main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Name = "BSTHelp").PerformClick())
+        Assert.Contains(Messages, Function(m) m.Contains("http://docs.vendor.example/UserManual/OnePortfolio.chm"))
+    End Sub
+
     <Fact>
     Public Sub ChangePasswordOpensTheSignedInUsersDialogWhichRefusesARestrictedPassword()
         Dim main = StartMainWindow()

@@ -17,9 +17,9 @@ Public Class RateDerivativeScreensTests
         Return dt
     End Function
 
-    ' PORTFOLIO > Forward Rate Agreement: the grid has the allocation columns; two funds' units that
-    ' fall short of the total face value are refused, and once they match the deal is saved with
-    ' both funds' rows and the fund limits the service worked out.
+    ' PORTFOLIO > Forward Rate Agreement: the grid has the allocation columns; the stock code is built
+    ' from the currency, the counterparty's cash code and the months; two funds' units that fall
+    ' short of the total face value are refused, and once they match both funds' rows are saved.
     <Fact>
     Public Sub FraDealEntryRefusesAnAllocationShortOfTheTotalThenSavesBothFunds()
         SignIn()
@@ -31,27 +31,30 @@ Public Class RateDerivativeScreensTests
                                           Assert.True(dt.Columns.Contains("qFundCode") AndAlso dt.Columns.Contains("UnitFaceValue") AndAlso dt.Columns.Contains("MaxLimitAdj"))
                                           Find(Of TextEdit)(uc, "txtMonth").Text = "3"
                                           Find(Of TextEdit)(uc, "txtStartMonth").Text = "3"
-                                          Find(Of TextEdit)(uc, "txtStockCode").Text = "FRAS6B01"
                                           Find(Of BaseEdit)(uc, "cmbSettCurr").EditValue = "MYR"
                                           Find(Of BaseEdit)(uc, "cmbCounterParty").EditValue = "BRK01"
                                           Find(Of BaseEdit)(uc, "cmbFloatIndex").EditValue = "KLIBOR3M"
-                                          Find(Of BaseEdit)(uc, "calcFixRate").EditValue = 3.5D
-                                          Find(Of BaseEdit)(uc, "calcTtlFaceValue").EditValue = CDec(units + 1000000)
-                                          Allocate(grid, "FUND01", CDbl(units), "FUND02", 500000.0)
+                                          Assert.Equal("FRA*MYR*B01*3M", Find(Of TextEdit)(uc, "txtStockCode").Text)
+                                          Find(Of CalcEdit)(uc, "calcFixRate").Value = 3.5D
+                                          Find(Of CalcEdit)(uc, "calcTtlFaceValue").Value = CDec(units + 1000000)
+                                          ' A fixed-rate opening receives the coupon: the total face value turns negative.
+                                          Assert.Equal(CDec(-units - 1000000), Find(Of CalcEdit)(uc, "calcTtlFaceValue").Value)
+                                          Allocate(grid, "FUND01", CDbl(-units), "FUND02", -500000.0)
                                           Press(uc, "btnSave")
-                                          Assert.True(Messages.Count = 1, String.Join(" | ", Messages))
-                                          Allocate(grid, "FUND01", CDbl(units), "FUND02", 1000000.0)
+                                          Assert.True(Messages.Count = 1 AndAlso Messages(0).Contains("Allocated"), String.Join(" | ", Messages))
+                                          Allocate(grid, "FUND01", CDbl(-units), "FUND02", -1000000.0)
                                           Press(uc, "btnSave")
                                       End Sub)
-        Assert.Equal(2, Messages.Count)
-        Dim saved = AppServer.Store.Table("FRATrn").Select("UnitFaceValue = " & units & " AND qFundCode = 'FUND01'")
+        Assert.True(Messages.Count = 2, String.Join(" | ", Messages))
+        Dim saved = AppServer.Store.Table("FRATrn").Select("UnitFaceValue = " & -units & " AND qFundCode = 'FUND01'")
         Assert.Single(saved)
     End Sub
 
-    ' PORTFOLIO > Interest Rate Swap Deal Entry: the grid has the allocation columns; a deal without
-    ' its counterparty is refused as missing information, and with it the two funds' rows are saved.
+    ' PORTFOLIO > Interest Rate Swap Deal Entry: the grid has the allocation columns; the stock code
+    ' is built from the currency, the counterparty's cash code and the tenor; a deal without its
+    ' valuation code is refused as missing information, and with it the two funds' rows are saved.
     <Fact>
-    Public Sub IrsDealEntryRefusesADealWithoutCounterpartyThenSavesBothFunds()
+    Public Sub IrsDealEntryRefusesADealWithoutValuationCodeThenSavesBothFunds()
         SignIn()
         Dim uc As New UCRPIRSDealEntry
         Dim units As Integer = New Random().Next(100, 900) * 1000
@@ -60,22 +63,21 @@ Public Class RateDerivativeScreensTests
                                           Dim grid = Find(Of GridControl)(uc, "gcIRS")
                                           Dim dt As DataTable = CType(grid.DataSource, DataTable)
                                           Assert.True(dt.Columns.Contains("qFundCode") AndAlso dt.Columns.Contains("UnitFaceValue") AndAlso dt.Columns.Contains("MaxLimitAdj"))
-                                          Find(Of TextEdit)(uc, "txtStockCode").Text = "IRSS6B01"
                                           Find(Of BaseEdit)(uc, "cmbSettCurr").EditValue = "MYR"
                                           Find(Of BaseEdit)(uc, "cmbFloatIndex").EditValue = "KLIBOR3M"
-                                          Find(Of TextEdit)(uc, "txtFrequency").Text = "4"
                                           Find(Of TextEdit)(uc, "txtFixTenor").Text = "5"
-                                          Find(Of TextEdit)(uc, "txtValCode").Text = "IRSS6B01*5Y"
-                                          Find(Of BaseEdit)(uc, "calcFixedRate").EditValue = 3.75D
+                                          Find(Of BaseEdit)(uc, "cmbCounterParty").EditValue = "BRK01"
+                                          Assert.Equal("IRS*MYR*B01*5M", Find(Of TextEdit)(uc, "txtStockCode").Text)
+                                          Find(Of CalcEdit)(uc, "calcFixedRate").Value = 3.75D
+                                          Find(Of TextEdit)(uc, "txtValCode").Text = ""
                                           Allocate(grid, "FUND01", CDbl(units), "FUND02", 250000.0)
                                           Press(uc, "btnSave")
                                           shown.AddRange(Messages)
-                                          Find(Of BaseEdit)(uc, "cmbCounterParty").EditValue = "BRK01"
-                                          Allocate(grid, "FUND01", CDbl(units), "FUND02", 250000.0)
+                                          Find(Of TextEdit)(uc, "txtValCode").Text = "IRS*MYR*B01*5M*S6B"
                                           Press(uc, "btnSave")
                                       End Sub)
-        Assert.True(shown.Count = 1, String.Join(" | ", Messages))
-        Assert.Equal(2, Messages.Count)
+        Assert.True(shown.Count = 1 AndAlso shown(0) = MainMdl.MYLanguage.Str_MissingInformation, String.Join(" | ", Messages))
+        Assert.True(Messages.Count = 2, String.Join(" | ", Messages))
         Dim saved = AppServer.Store.Table("IRSTrn").Select("UnitFaceValue = " & units & " AND qFundCode = 'FUND01'")
         Assert.Single(saved)
     End Sub

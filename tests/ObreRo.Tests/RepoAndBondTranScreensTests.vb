@@ -7,7 +7,7 @@ Public Class RepoAndBondTranScreensTests
         SignIn()
         Dim _uc As New ObreRo.UcRPBNDMultipurposeTran
         Dim remark As String = "MPT-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim cost As String = Nothing, net As String = Nothing, rate As String = Nothing, maturity As Date
+        Dim cost As String = Nothing, net As String = Nothing, fundAfter As String = Nothing, maturity As Date
         OpenTab(_uc, "Multipurpose Transaction", Sub()
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbStockCode").SetMyValue("MGS2030")
                                                      maturity = Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpMaturityDate").DateTime
@@ -24,15 +24,16 @@ Public Class RepoAndBondTranScreensTests
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND01")
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbCPCode").SetMyValue("DDSBRK1")
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbInvType").SetMyValue("AFS")
-                                                     rate = Find(Of DevExpress.XtraEditors.TextEdit)(_uc, "txtExchgRate").Text
-                                                     Diagnostics.Process.Start("import", "-window root /tmp/s6e-mpt.png").WaitForExit()
                                                      Answers.Enqueue(DialogResult.OK)
                                                      Press(_uc, "BtnSave")
+                                                     fundAfter = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").Text
                                                  End Sub)
         Assert.Equal(985000D, CDec(cost))
         Assert.Equal(-984980D, CDec(net))
         Assert.Equal(New Date(2026, 1, 2), maturity)
-        Assert.Contains("Done", Messages)
+        ' The save was confirmed and done; the form is reset for the next entry.
+        Assert.Equal({"Would you like to continue save?", "Done"}, Messages.ToArray())
+        Assert.Equal("", fundAfter)
         Dim saved = AppServer.Store.Table("BoAAAMultipurposeTrn").Select("Remarks = '" & remark & "'")
         Assert.Single(saved)
         Assert.Equal("FUND01", CStr(saved(0)("qFundCode")))
@@ -53,7 +54,6 @@ Public Class RepoAndBondTranScreensTests
                                                 noBonds = Not Find(Of DevExpress.XtraEditors.SimpleButton)(_uc, "btnSave").Enabled
                                                 fund.SetMyValue("FUND05")
                                                 listed = ListedIn(grid, "qMasterID")
-                                                Diagnostics.Process.Start("import", "-window root /tmp/s6e-rr.png").WaitForExit()
                                                 Press(_uc, "btnSave")
                                             End Sub)
         Assert.True(noBonds)

@@ -142,10 +142,18 @@ Public Class ScreensOfPiece6Tests
                                   added.AddRange(frmRP.ListPassword.Items.Cast(Of Object).Select(Function(o) CStr(o)))
                                   frmRP.ListPassword.SelectedItem = "Drop" & stamp
                                   frmRP.BtnRemovePass.PerformClick()
-                                  Assert.Equal({"Keep" & stamp}, frmRP.ListPassword.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+                                  Assert.Equal({"Keep" & stamp}, frmRP.ListPassword.Items.Cast(Of Object).Select(Function(o) CStr(o)).Where(Function(pw) pw.EndsWith(stamp)).ToArray())
                               End Sub)
         End Using
-        Assert.Equal({"Keep" & stamp, "Drop" & stamp}, added.ToArray())
+        ' Listed after the passwords stored before (the blank one was not added).
+        Assert.Equal({"Keep" & stamp, "Drop" & stamp}, added.Skip(added.Count - 2).ToArray())
+        Assert.DoesNotContain("   ", added)
+        ' Opened again, the window lists the passwords kept.
+        Using frmRP = New FormRestrictedPassword
+            OpenDialog(frmRP, Sub() added = frmRP.ListPassword.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToList())
+        End Using
+        Assert.Contains("Keep" & stamp, added)
+        Assert.DoesNotContain("Drop" & stamp, added)
         Dim stored = AppServer.Store.Table("_UserRestrictedPassword").Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qRestrictedPassword"))).ToList()
         Assert.Contains("Keep" & stamp, stored)
         Assert.DoesNotContain("Drop" & stamp, stored)

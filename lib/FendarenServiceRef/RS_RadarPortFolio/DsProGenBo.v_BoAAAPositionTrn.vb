@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of v_BoAAAPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("v_BoAAAPositionTrn", "qFundCode", GetType(String), "qStockCode", GetType(String), "AccDate", GetType(DateTime), "ContractNote", GetType(String), "CummFV", GetType(Decimal), "SCGrossProceed", GetType(Decimal), "SCNetProceed", GetType(Decimal), "SettCurrency", GetType(String), "SettFlag", GetType(String), "StockName", GetType(String), "TradeDate", GetType(DateTime), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qTranMethod", GetType(String), "qTrnCode", GetType(String))
+                MyBase.New("v_BoAAAPositionTrn", "qFundCode", GetType(String), "qStockCode", GetType(String), "AccDate", GetType(DateTime), "ContractNote", GetType(String), "CummFV", GetType(Decimal), "SCGrossProceed", GetType(Decimal), "SCNetProceed", GetType(Decimal), "SettCurrency", GetType(String), "SettFlag", GetType(String), "StockName", GetType(String), "TradeDate", GetType(DateTime), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qTranMethod", GetType(String), "qTrnCode", GetType(String), "UnitFaceValue", GetType(Decimal))
             End Sub
 
             Public Function Newv_BoAAAPositionTrnRow() As v_BoAAAPositionTrnRow

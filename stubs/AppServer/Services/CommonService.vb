@@ -59,7 +59,7 @@ Namespace Services
 
         Public Function RunQuery(Optional ByVal strSQL As String = "") As DataSet Implements ICommonService.RunQuery
             ' A plain SELECT of columns of one stored table (no TOP, ORDER BY or GROUP BY) gives one table of the selected columns.
-            Dim query As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+(?!top\s|distinct\s)([\w\[\]=.]+(?:\s*,\s*[\w\[\]=.]+)*)\s+from\s+(\w+)(?:\s+where\s+((?:(?!\border\s+by\b|\bgroup\s+by\b).)+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
+            Dim query As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+(?!top\s|distinct\s)([\w\[\]=.]+(?:\s*,\s*[\w\[\]=.]+)*)\s+from\s+\[?(\w+)\]?(?:\s+where\s+((?:(?!\border\s+by\b|\bgroup\s+by\b).)+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
             Dim result As New DataSet("RunQuery")
             If query.Success Then
                 Dim selected As DataTable = Store.LookUp(New DataTable(query.Groups(2).Value), query.Groups(1).Value.Replace(","c, "|"c), query.Groups(2).Value, "", query.Groups(3).Value, "", "")
@@ -70,14 +70,14 @@ Namespace Services
                 result.Tables.Add(selected)
             Else
                 ' A SELECT of fields computed per row (named with AS) or of * from one stored table.
-                Dim computed As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+(?!top\s|distinct\s)(.+?)\s+from\s+(?:dbo\.)?(\w+)(?:\s+where\s+((?:(?!\bjoin\b|\border\s+by\b|\bgroup\s+by\b|\bselect\b).)+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
+                Dim computed As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+(?!top\s|distinct\s)(.+?)\s+from\s+(?:dbo\.)?\[?(\w+)\]?(?:\s+where\s+((?:(?!\bjoin\b|\border\s+by\b|\bgroup\s+by\b|\bselect\b).)+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
                 ' (a function not listed there gives no table, as before)
                 Try
                     If computed.Success Then result.Tables.Add(ComputedSelect(computed.Groups(1).Value, computed.Groups(2).Value, computed.Groups(3).Value))
                 Catch ex As NotSupportedException
                 End Try
                 ' SELECT TOP n of columns of one stored table, in the order asked: the first n rows.
-                Dim topRows As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+top\s+(\d+)\s+([\w\[\]]+(?:\s*,\s*[\w\[\]]+)*)\s+from\s+(?:dbo\.)?(\w+)(?:\s+where\s+((?:(?!\border\s+by\b).)+))?(?:\s+order\s+by\s+([\w\s,]+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
+                Dim topRows As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(strSQL, ""), "^\s*select\s+top\s+(\d+)\s+([\w\[\]]+(?:\s*,\s*[\w\[\]]+)*)\s+from\s+(?:dbo\.)?\[?(\w+)\]?(?:\s+where\s+((?:(?!\border\s+by\b).)+))?(?:\s+order\s+by\s+([\w\s,]+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Singleline)
                 If topRows.Success Then
                     Dim view As New DataView(ComputedSelect("*", topRows.Groups(3).Value, topRows.Groups(4).Value))
                     Dim names As String() = topRows.Groups(2).Value.Split(","c).Select(Function(c) c.Trim().Trim("["c, "]"c)).ToArray()

@@ -11,6 +11,10 @@ Namespace Services
         End Function
 
         Public Sub AddBNDMultipurposeTrn(ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal TranMethod As Integer, ByVal AccDate As Date, ByVal ValueDate As Date, ByVal ReversalDate As Date, ByVal Unit As Double, ByVal Price As Double, ByVal MeYield As Double, ByVal SCNetProceed As Double, ByVal Expenses As Double, ByVal AmortAccre As Double, ByVal PreAcq As Double, ByVal lstRemarks As String, ByVal MaturityDate As Date, ByVal ExchgRate As String, ByVal Income As String, ByVal InvType As String, ByVal arg19 As String, ByVal CPCode As String, ByVal Cost As String, ByVal Gains As String) Implements IRadarPortFolioService.AddBNDMultipurposeTrn
+            ' The bond multipurpose transaction as entered (no master ID under the averaging method, TranMethod 5).
+            Store.Insert("BoAAAMultipurposeTrn", "qMasterID", MasterID, "qFundCode", FundCode, "qStockCode", StockCode, "TranMethod", TranMethod, "AccDate", AccDate, "ValDate", ValueDate, "ReversalDate", ReversalDate,
+                         "UnitFaceValue", Unit, "Price", Price, "PurchaseYield", MeYield, "SCNetProceed", SCNetProceed, "Expenses", Expenses, "AmortAccre", AmortAccre, "PreAcq", PreAcq, "Remarks", lstRemarks,
+                         "MaturityDate", MaturityDate, "ExchgRate", ExchgRate, "Income", Income, "qInvType", InvType, "qCPCode", CPCode, "CostSC", Cost, "Gains", Gains)
         End Sub
 
         Public Sub AddCouponCapitalisation(ByVal EventID As String, ByVal SCNetProceed As String, ByVal Expenses As String, ByVal AccDate As Date, ByVal Unit As String, ByVal Price As String, ByVal lstRemarks As String) Implements IRadarPortFolioService.AddCouponCapitalisation
@@ -399,7 +403,7 @@ Namespace Services
                 For Each name As String In {"qFundCode", "qStockCode", "qTrnCode", "qMasterID", "ParcelID", "Remarks", "ValCode", "FloatIndex", "SecFloatIndex", "Veto", "VetoErr"}
                     dt.Columns.Add(name, GetType(String)).DefaultValue = ""
                 Next
-                For Each name As String In {"UnitFaceValue", "CummFV", "TranPrice", "FixedRate", "FloatRate", "WSProfit", "WSPrice", "ExchgRateSF", "FXExchgRate", "SCGrossProceed", "SCNetProceed", "SecondPrincipal", "SwapNetProceed", "VAT", "NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Frequency", "DayCountBasis"}
+                For Each name As String In {"UnitFaceValue", "CummFV", "TranPrice", "FixedRate", "FloatRate", "WSProfit", "WSPrice", "MarketValue", "ExchgRateSF", "FXExchgRate", "SCGrossProceed", "SCNetProceed", "SecondPrincipal", "SwapNetProceed", "VAT", "NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Frequency", "DayCountBasis"}
                     dt.Columns.Add(name, GetType(Double)).DefaultValue = 0
                 Next
                 For Each name As String In {"PurchaseDate", "LCD", "NCD"}

@@ -145,6 +145,11 @@ Namespace Services
         End Function
 
         Public Function GetExchangeRateSingleRow(ByVal DT As DataTable, ByVal FundCode As String, ByVal qStockCode As String, ByVal TradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateSingleRow
+            ' The stock's rows get the rate of its currency to the fund's: the store keeps no rates,
+            ' so 1, as UtilityService.GetExchangeRate answers.
+            For Each row As DataRow In DT.Rows
+                If row.RowState <> DataRowState.Deleted AndAlso Text(row("qStockCode")) = qStockCode Then row("ERate") = 1
+            Next
             Return DT
         End Function
 
@@ -546,7 +551,14 @@ Namespace Services
         End Function
 
         Public Function SaveOrderSingleFund(ByVal DT As DataTable, ByVal FundCode As String) As Boolean Implements IRadarStockService.SaveOrderSingleFund
-            Save(DT)
+            ' Each listed stock with an order quantity becomes an equity order of the fund (SP buy,
+            ' SS sell); the rows without one are only the fund's holdings shown.
+            For Each row As DataRow In DT.Rows
+                If row.RowState = DataRowState.Deleted OrElse Num(row("OrderQty")) <= 0 Then Continue For
+                Dim orderNo As String = NextNo("ORDSF")
+                Insert("FoEqtPositionTrn", "qStkTrnID", orderNo, "qOrderID", orderNo, "qFundCode", FundCode, "qStockCode", row("qStockCode"), "qTrnCode", If(Text(row("BuySell")) = "SELL", "SS", "SP"),
+                       "TradeDate", row("TradeDate"), "SettleDate", row("SettleDate"), "OrderQty", row("OrderQty"), "OrderPrice", row("Price"), "KeyInDate", Now)
+            Next
             Return True
         End Function
 
