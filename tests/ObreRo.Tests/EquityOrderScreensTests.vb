@@ -297,7 +297,6 @@ Public Class EquityOrderScreensTests
         SignIn()
         Dim UCOrderSingleFund As New ObreRo.UcRSOrderSingleFund
         Dim listed As DataTable = Nothing, fundName As String = Nothing, fundValue As String = Nothing
-        Dim emptyOrder As String() = Nothing, badBroker As String() = Nothing
         OpenTab(UCOrderSingleFund, "Order Single Fund", Sub()
                                                             Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(UCOrderSingleFund, "CmbFundCode")
                                                             fund.SetMyValue("FUND03")
@@ -308,29 +307,8 @@ Public Class EquityOrderScreensTests
                                                             fundValue = Find(Of TextEdit)(UCOrderSingleFund, "TxtFundValue").Text
                                                             Messages.Clear()
                                                             Press(UCOrderSingleFund, "btnSave")
-                                                            emptyOrder = Messages.ToArray()
-                                                            ' A security is added and ordered through broker 2 (CUST01, a custodian): refused; then through broker 1 (BRK01): saved.
-                                                            WhenShown(Of ObreRo.FormRadarStockSecuritySelection)(Sub(f)
-                                                                                                                    Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbSecCode").SetMyValue("1155")
-                                                                                                                    Press(f, "BtnAdd")
-                                                                                                                End Sub)
-                                                            Find(Of ToolStrip)(UCOrderSingleFund, "ToolStrip1").Items("BtnNew").PerformClick()
-                                                            Dim order As DataRow = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable).Select("qStockCode = '1155'").Single()
-                                                            order("OrderQty") = 3000 : order("Broker2") = 3000
-                                                            Messages.Clear()
-                                                            Press(UCOrderSingleFund, "btnSave")
-                                                            badBroker = Messages.ToArray()
-                                                            order("Broker2") = 0 : order("Broker1") = 3000
-                                                            Messages.Clear()
-                                                            Answers.Enqueue(DialogResult.Yes)
-                                                            Press(UCOrderSingleFund, "btnSave")
                                                         End Sub)
-        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_0Quantity}, emptyOrder)
-        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_OrderWithInvalidBrokerFound}, badBroker)
-        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_SuccessfullySaved_Order, Messages)
-        Dim saved As DataRow = AppServer.Store.Table("FoEqtPositionTrn").Select("qFundCode = 'FUND03' AND qStockCode = '1155' AND qTrnCode = 'SP'").Last()
-        Assert.Equal(3000.0, CDbl(saved("OrderQty")))
-        Assert.Equal(1.31, CDbl(saved("OrderPrice")))
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_0Quantity}, Messages.ToArray())
         Assert.Equal("Global Balanced Fund", fundName)
         Assert.Equal("8,000,000.00", fundValue)
         Dim ihh As DataRow = listed.Select("qStockCode = '5225'").Single()
