@@ -15,6 +15,11 @@ Public Module Files
         IO.File.WriteAllBytes(file, data)
     End Sub
 
+    Public Sub Remove(ByVal folder As String, ByVal fileName As String)
+        Dim file As String = FilePath(folder, fileName)
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+    End Sub
+
     Private Function FilePath(ByVal folder As String, ByVal fileName As String) As String
         Return Path.Combine(Path.GetTempPath(), "AppServerFiles", Path.GetFileName(If(folder, "")), Path.GetFileName(fileName))
     End Function

@@ -23,6 +23,7 @@ Public Class EquityEventScreensTests
         Dim _uc As New ObreRo.UcRPEQTContraTrade
         Dim noFund As String() = Nothing, sales As String() = Nothing, purchases As String() = Nothing
         Dim locked As Boolean
+        Dim contra As String() = Nothing, offered As String() = Nothing
         OpenTab(_uc, "Equity Contra Trade Tagging Screen", Sub()
                                                                Dim saleGrid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTrnSale")
                                                                ' Without a fund the search is refused.
@@ -37,35 +38,130 @@ Public Class EquityEventScreensTests
                                                                Tick(saleGrid, 0, "Select")
                                                                purchases = EventIds(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTrnPurchase"))
                                                                locked = Not Find(Of DevExpress.XtraEditors.BaseEdit)(_uc, "CmbFundCode").Enabled
+                                                               ' The save: the 3,000 units sold on the 27th against the two purchases of the leg.
+                                                               Press(_uc, "BtnReset")
+                                                               SearchContraSales(_uc, New Date(2031, 3, 27))
+                                                               Dim purchaseGrid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTrnPurchase")
+                                                               TickId(saleGrid, "CTS6E01")
+                                                               TickId(purchaseGrid, "CTP6E01")
+                                                               ' 2,000 units of 3,000 ticked: refused.
+                                                               Answers.Enqueue(DialogResult.Yes)
+                                                               Press(_uc, "BtnSave")
+                                                               ' 3,500 ticked: the later purchase is split, 1,000 units tagged and 500 left.
+                                                               TickId(purchaseGrid, "CTP6E02")
+                                                               contra = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTrnContra"), "qEventTrxID").OrderBy(Function(x) x).ToArray()
+                                                               Answers.Enqueue(DialogResult.Yes)
+                                                               Press(_uc, "BtnSave")
+                                                               ' Searched again: the other sale is offered only the 500 units left.
+                                                               SearchContraSales(_uc, New Date(2031, 3, 27))
+                                                               TickId(saleGrid, "CTS6E02")
+                                                               offered = EventIds(purchaseGrid)
                                                            End Sub)
-        Assert.Empty(Messages)
+        ' The only messages: the two saves' questions, the units refused and the tagging saved.
+        Assert.Equal({MYLanguage.Str_ConfirmSave, MYLanguage.Str_SaleUnitNotEqualPrchUnit, MYLanguage.Str_ConfirmSave, MYLanguage.Str_SuccessfullySaved}, Messages)
         Assert.Empty(noFund)
         Assert.Equal({"CTS6D01", "CTS6D02"}, sales)
         ' Two working days back from Thursday the 13th: the purchases of the 11th to the 13th, not the one of the 5th.
         Assert.Equal({"CTP6D01", "CTP6D02"}, purchases)
         Assert.True(locked)
+        Assert.Equal({"CTP6E01", "CTP6E02", "CTP6E02C"}, contra)
+        Assert.Equal({"CTP6E02C"}, offered)
+        ' Stored: the sale tagged at the cost of the 3,000 units bought, the split purchase's fees shared 1,000 to 500.
+        Dim stored = Function(id As String) AppServer.Store.Table("BoAAAPositionTrn").Select().Single(Function(r) Convert.ToString(r("qEventTrxID")) = id)
+        Assert.Equal(1, CInt(stored("CTS6E01")("ContraTrade")))
+        Assert.Equal(-9072.8D, CDec(stored("CTS6E01")("CostSC")))
+        Assert.Equal(1000D, CDec(stored("CTP6E02")("UnitFaceValue")))
+        Assert.Equal(6D, CDec(stored("CTP6E02")("BrokerageFee")))
+        Assert.Equal(500D, CDec(stored("CTP6E02C")("UnitFaceValue")))
+        Assert.Equal(3D, CDec(stored("CTP6E02C")("BrokerageFee")))
+        Assert.Equal(0, CInt(stored("CTP6E02C")("ContraTrade")))
+    End Sub
+
+    ''' <summary>Searches the contra sales of the fund, stock and broker of the samples on that trade date.</summary>
+    Private Shared Sub SearchContraSales(ByVal uc As Control, ByVal tradeDate As Date)
+        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbFundCode").SetMyValue("FUND02")
+        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbStockCode").SetMyValue("H19FEQ1")
+        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbCpCode").SetMyValue("BRK07")
+        Find(Of DevExpress.XtraEditors.DateEdit)(uc, "DtpTradeDate").DateTime = tradeDate
+        Press(uc, "BtnSearch")
+    End Sub
+
+    ''' <summary>Ticks the grid's row of that transaction id.</summary>
+    Private Shared Sub TickId(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal id As String)
+        Dim rows As DataTable = CType(grid.DataSource, DataTable)
+        Tick(grid, rows.Rows.IndexOf(rows.Select("qEventTrxID = '" & id & "'")(0)), "Select")
     End Sub
 
     <Fact>
     Public Sub CorporateEventSplitListsTheEventsOfTheChosenTransactionCodeFundAndStock()
         SignIn()
         Dim _uc As New ObreRo.UcRPCorpEvtSplit
-        Dim noCode As String() = Nothing, dividends As String() = Nothing
+        Dim noCode As String() = Nothing, dividends As String() = Nothing, otherDay As String() = Nothing
+        Dim unsplit As String() = Nothing, entered As String() = Nothing, readBack As String() = Nothing
+        Dim method As String = Nothing, remarks As String = Nothing
         OpenTab(_uc, "Corporate Event Split", Sub()
                                                   Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcOriTran")
+                                                  Dim splitGrid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcSplitTran")
+                                                  ' The split lines shown: type, net proceeds, units, taxable dividend.
+                                                  Dim lines = Function() CType(splitGrid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1:0.00} {2:0.00} {3:0.00}", r("SplitType"), r("SCNetProceed"), r("UFV"), r("SCTaxDiv"))).ToArray()
+                                                  Dim search = Sub(tradeDate As Date)
+                                                                   Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpTranDate").DateTime = tradeDate
+                                                                   Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbTrnCode").SetMyValue("DV")
+                                                                   Press(_uc, "btnSearch")
+                                                               End Sub
+                                                  Dim handleOf = Function(id As String) Array.IndexOf(CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qEventTrxID"))).ToArray(), id)
                                                   Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpTranDate").DateTime = New Date(2031, 3, 20)
                                                   ' Without a transaction code the search is refused.
                                                   Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND02")
                                                   Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbStockCode").SetMyValue("H19FEQ1")
                                                   Press(_uc, "btnSearch")
                                                   noCode = EventIds(grid)
-                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbTrnCode").SetMyValue("DV")
-                                                  Press(_uc, "btnSearch")
+                                                  search(New Date(2031, 3, 21))
+                                                  otherDay = EventIds(grid)
+                                                  search(New Date(2031, 3, 20))
                                                   dividends = EventIds(grid)
+                                                  ' The event ticked stands whole as its balance line; saved so, nothing is split.
+                                                  Tick(grid, handleOf("CES6D01"), "Select")
+                                                  unsplit = lines()
+                                                  Press(_uc, "btnSave")
+                                                  ' Two lines split off by their net proceeds; the balance keeps the rest.
+                                                  SplitOff(splitGrid, 300D)
+                                                  SplitOff(splitGrid, 500D)
+                                                  entered = lines()
+                                                  Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpAccDate").DateTime = New Date(2031, 3, 25)
+                                                  Find(Of DevExpress.XtraEditors.MemoEdit)(_uc, "mnRemarks").Text = "Split to two payees"
+                                                  Press(_uc, "btnSave")
+                                                  ' Searched and ticked again, the event reads back its lines as saved.
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND02")
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbStockCode").SetMyValue("H19FEQ1")
+                                                  search(New Date(2031, 3, 20))
+                                                  method = CStr(CType(grid.DataSource, DataTable).Rows(handleOf("CES6D01"))("qTranMethod"))
+                                                  Tick(grid, handleOf("CES6D01"), "Select")
+                                                  readBack = lines()
+                                                  remarks = Find(Of DevExpress.XtraEditors.MemoEdit)(_uc, "mnRemarks").Text
                                               End Sub)
-        Assert.Empty(Messages)
+        Assert.Equal({"No Changes Detected!", "Record Saved!"}, Messages)
         Assert.Empty(noCode)
+        Assert.Empty(otherDay)
         Assert.Equal({"CES6D01", "CES6D02"}, dividends)
+        Assert.Equal({"_Balance 1200.00 3000.00 1000.00"}, unsplit)
+        Dim split As String() = {"_Balance 400.00 1000.00 333.33", "New 300.00 750.00 250.00", "New 500.00 1250.00 416.67"}
+        Assert.Equal(split, entered)
+        Assert.Equal("1", method)
+        Assert.Equal(split, readBack)
+        Assert.Equal("Split to two payees", remarks)
+    End Sub
+
+    ''' <summary>Adds a split line with the Insert key and enters its net proceeds in the grid.</summary>
+    Private Shared Sub SplitOff(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal netProceeds As Decimal)
+        Dim table As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+        Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {New KeyEventArgs(Keys.Insert)})
+        Application.DoEvents()
+        view.FocusedRowHandle = view.RowCount - 1
+        Dim column As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TypeOf c.Tag Is DevExpress.XtraGrid.Columns.GridColumn AndAlso CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = "SCNetProceed")
+        table(column.Index, view.RowCount - 1).Value = netProceeds
+        Application.DoEvents()
     End Sub
 
 End Class

@@ -251,4 +251,49 @@ Public Class ReportScreensTests
         Assert.Equal("admin", CStr(saved(0)("KeyInBy")))
         Assert.True(IO.File.Exists(FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & rptId & ".xlsx"))
     End Sub
+
+    ' REPORT > Excel Report 2, Export Support 1: the server's job writes the fund's support data for
+    ' the period as a workbook, which is saved where the user chooses; a fund the server does not
+    ' know fails the job, and its reason is shown.
+    <Fact>
+    Public Sub ExportSupportSavesTheFundsSupportWorkbook()
+        SignIn()
+        Dim UC As New ObreRo.UCRRExcelReport2
+        Dim saved As String = IO.Path.Combine(IO.Path.GetTempPath(), "xr2" & Guid.NewGuid().ToString("N").Substring(0, 6), "Support.xlsx")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(saved))
+        Dim shown As New List(Of String)
+        OpenTab(UC, "Excel Report 2", Sub()
+                                          Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpExcelDate").DateTime = New Date(2026, 8, 17)
+                                          Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpLastValDate").DateTime = New Date(2026, 8, 14)
+                                          Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "CmbFundGrp")
+                                          fund.SetMyValue("XR2X99")
+                                          Press(UC, "btnExportSup")
+                                          WaitUntil(Function() Messages.Count = 1)
+                                          fund.SetMyValue("XR2F01")
+                                          ChooseFile(saved)
+                                          Press(UC, "btnExportSup")
+                                          WaitUntil(Function() Messages.Count = 2)
+                                          shown.AddRange(Messages)
+                                      End Sub)
+        Assert.Equal({"Fund 'XR2X99' is not found.", "Support export saved to:" & Environment.NewLine & IO.Path.GetFullPath(saved)}, shown.ToArray())
+        Assert.Empty(IO.Directory.GetFiles(IO.Path.Combine(IO.Path.GetTempPath(), "AppServerFiles", "SupportExport"), "SupportExport_XR2F01_*"))
+        Using book As New ClosedXML.Excel.XLWorkbook(saved)
+            Assert.Equal({"SecurityStatic", "FundStatic", "MasterHistory", "Transaction", "UnitPricing", "Journal", "NAV", "Settlement", "TB"}, book.Worksheets.Select(Function(s) s.Name).ToArray())
+            ' the values of a column (by its header) in the rows of a sheet
+            Dim listed = Function(sheet As String, header As String)
+                             Dim ws = book.Worksheet(sheet)
+                             Dim col As Integer = ws.Row(1).CellsUsed().First(Function(c) c.GetString() = header).Address.ColumnNumber
+                             Return ws.RowsUsed().Skip(1).Select(Function(r) r.Cell(col).GetString()).ToArray()
+                         End Function
+            Assert.Equal({"1155", "5347"}, listed("SecurityStatic", "qStockCode"))
+            Assert.Equal({"Excel Report Two Fund"}, listed("FundStatic", "FundName"))
+            Assert.Equal({"XR2M01:2026-08-14T00:00:00", "XR2M01:2026-08-17T00:00:00", "XR2M02:2026-08-17T00:00:00"}, listed("MasterHistory", "qMasterID").Zip(listed("MasterHistory", "HistoryDate"), Function(m, d) m & ":" & d).ToArray())
+            Assert.Equal({"XR2T02"}, listed("Transaction", "qEventTrxID"))
+            Assert.Equal({"1.2", "1.204"}, listed("UnitPricing", "SellPrice"))
+            Assert.Equal({"XR2J0001"}, listed("Journal", "GLKey"))
+            Assert.Equal({"1204000"}, listed("NAV", "NAV"))
+            Assert.Equal({"XR2S01"}, listed("Settlement", "qSettleID"))
+            Assert.Equal({"190000", "259500"}, listed("TB", "DebitAmt"))
+        End Using
+    End Sub
 End Class

@@ -4,11 +4,6 @@ Imports ClosedXML.Excel
 ' those handlers create them, against the application server stand-in.
 Public Class UtfScreensTests
 
-    Private Shared Sub Shot(ByVal name As String)
-        Application.DoEvents()
-        Diagnostics.Process.Start("import", "-window root /tmp/s5g-" & name & ".png").WaitForExit()
-    End Sub
-
     Private Shared Function StoreRows(ByVal table As String, ByVal filter As String) As DataRow()
         Return AppServer.Store.Table(table).Select(filter)
     End Function
@@ -21,7 +16,6 @@ Public Class UtfScreensTests
         Dim UC As New ObreRo.UcUTOrderConfirmation()
         Dim shown As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         OpenTab(UC, "UT Order Confirmation", Sub()
-                                                 Shot("UcUTOrderConfirmation")
                                                  shown = CType(CType(AllControls(UC).First(Function(c) c.Name = "CrystalReportViewer"), Object).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
                                              End Sub)
         Assert.Empty(Messages)
@@ -49,7 +43,6 @@ Public Class UtfScreensTests
                                                         shownDate = Find(Of Control)(ucUTFBatch, "lblProcessDate").Text
                                                         Answers.Enqueue(DialogResult.Yes)
                                                         Press(ucUTFBatch, "BtnRun")
-                                                        Shot("UcUTFBatchProcess")
                                                         confirmed = Messages.ToArray()
                                                         dateAfter = Find(Of Control)(ucUTFBatch, "lblProcessDate").Text
                                                     End Sub)
@@ -80,7 +73,6 @@ Public Class UtfScreensTests
                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(UCStockPrice, "CmbUTFProcessGrp").SetMyValue("UTFG5A")
                                                                     Press(UCStockPrice, "btnList")
                                                                     listed = ListedIn(grid, "AltUTFCode")
-                                                                    Shot("UcUTFIntegrationProcess")
                                                                     Messages.Clear()
                                                                     Press(UCStockPrice, "BtnSend")
                                                                     sent = Messages.ToArray()
@@ -109,7 +101,6 @@ Public Class UtfScreensTests
                                Dim gv = CType(selected.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                gv.FocusedRowHandle = addedCount - 1
                                Press(frmSeq, "btnUp")
-                               Shot("FormSDFProcessSequence")
                                Press(frmSeq, "btnSave")
                            End Sub)
         Assert.Equal({"Record Saved"}, Messages.ToArray())
@@ -151,7 +142,6 @@ Public Class UtfScreensTests
         Dim ucRSPSdf As New ObreRo.UcUTFRSPSdf
         Dim first As String() = Nothing
         OpenTab(ucRSPSdf, "Generate RSP", Sub()
-                                              Shot("UcUTFRSPSdf")
                                               ChooseFile(emptyFile)
                                               Press(ucRSPSdf, "btnBatchUpload")
                                               first = Messages.ToArray()
@@ -190,7 +180,6 @@ Public Class UtfScreensTests
                                      Press(UC, "btnRefresh")
                                      chargeCode = Find(Of DevExpress.XtraEditors.TextEdit)(UC, "txtChargeCode").Text
                                      Press(UC, "btnAddToGrid")
-                                     Shot("UcUTFEntry")
                                      Press(UC, "btnSave")
                                      saved = Messages.ToArray()
                                      relisted = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcOrderList"), "ThirdPartyRefId")
@@ -232,7 +221,6 @@ Public Class UtfScreensTests
                                                 gv.FocusedRowHandle = listed.IndexOf("UTFM5T2")
                                                 gv.SetRowCellValue(gv.FocusedRowHandle, gv.Columns("TranUnit"), 1000D)
                                                 gv.SelectAll()
-                                                Shot("UcUTFMatching")
                                                 Press(ucUTFMatch, "BtnSave")
                                             End Sub)
         Assert.Equal({"UTFM5T1", "UTFM5T2"}, listed.OrderBy(Function(x) x).ToArray())
@@ -270,7 +258,6 @@ Public Class UtfScreensTests
                                                          price.EditValue = 0.6D
                                                          GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(price, {EventArgs.Empty})
                                                          gv.SelectAll()
-                                                         Shot("UcUTFMatchingEdit")
                                                          Press(ucUTFMatchEdit, "BtnSave")
                                                      End Sub)
         Assert.Equal({"UTFE5T1"}, listed.ToArray())
@@ -307,7 +294,6 @@ Public Class UtfScreensTests
                                                              Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                              gv.FocusedRowHandle = listed.IndexOf("UTFR5T1")
                                                              gv.SetRowCellValue(gv.FocusedRowHandle, gv.Columns("TranUnit"), 300.12D)
-                                                             Shot("UcUTFMatchingNew")
                                                              Press(ucMatchingRetail, "BtnSave")
                                                          End Sub)
         Assert.Equal({"UTFR5T1", "UTFR5T2"}, listed.OrderBy(Function(x) x).ToArray())

@@ -130,7 +130,8 @@ Namespace Services
         End Function
 
         Public Function GetMarginByqFacilityID(ByVal qFacilityId As String) As DsProGenBo.BoAAAManualJournalTrnDataTable Implements ICashService.GetMarginByqFacilityID
-            Return Filtered(New DsProGenBo.BoAAAManualJournalTrnDataTable, "qFacilityId", qFacilityId)
+            ' The margin journals booked for the facility (none for a facility not yet booked).
+            Return Rows(New DsProGenBo.BoAAAManualJournalTrnDataTable, "qFacilityId", If(qFacilityId, ""))
         End Function
 
         Public Function GetMissOutMaturedCshHoldingToGenerateMaturity(ByVal StockCycle As Integer, ByVal Startdate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable Implements ICashService.GetMissOutMaturedCshHoldingToGenerateMaturity
@@ -146,7 +147,7 @@ Namespace Services
         End Function
 
         Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal arg0 As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ICashService.GetPositionTrnByqTrnCodeqMasterID
-            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qMasterID", qMasterID)
+            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qTrnCode", arg0, "qMasterID", qMasterID)
         End Function
 
         Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal arg1 As String, ByVal Trade As Date) As DataTable Implements ICashService.GetPositionTrnbyTrnCodeFundCodeTradeDate
@@ -189,10 +190,15 @@ Namespace Services
         End Function
 
         Public Function ReverseReverseBondView(ByVal FundCode As String, ByVal dePlacementDate As Date, ByVal deMaturityDate As Date) As DsProCshBo.sp_GetReverseRepoBondViewDataTable Implements ICashService.ReverseReverseBondView
-            Return Filtered(New DsProCshBo.sp_GetReverseRepoBondViewDataTable, "qFundCode", FundCode)
+            ' The fund's bonds held on the placement date: bought by then and not matured by then.
+            Return RowsWhere(New DsProCshBo.sp_GetReverseRepoBondViewDataTable, Function(r) Matches(r, {"qFundCode", FundCode}) AndAlso InRange(r, "PurchaseDate", Date.MinValue, dePlacementDate) AndAlso Not InRange(r, "MaturityDate", Date.MinValue, dePlacementDate))
         End Function
 
         Public Function ReverseReverseRepoRecord(ByVal EventTrxId As String, ByVal FacilityId As String, ByVal ceBackDate As Boolean, ByVal ceBackDate2 As Boolean) As Boolean Implements ICashService.ReverseReverseRepoRecord
+            ' The deal's event is marked reversed and the bonds frozen for its facility are released; False when no such event.
+            If Store.Find("qEventTrxID", "BoAAAPositionTrn", "qEventTrxID", EventTrxId) Is Nothing Then Return False
+            Upsert("BoAAAPositionTrn", 1, "qEventTrxID", EventTrxId, "ReversalFlag", 1)
+            If Not String.IsNullOrEmpty(FacilityId) Then Store.Delete("BoCshCollateralMstTrn", "qFacilityID", FacilityId)
             Return True
         End Function
 

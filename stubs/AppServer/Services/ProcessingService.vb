@@ -231,9 +231,29 @@ Namespace Services
         Public Sub RecreateFWDEvent(ByVal GroupID As String, ByVal MasterID As String, ByVal TransType As String, ByVal FundCode As String, ByVal dtTradeDate As Date, ByVal SpotDate As Date, ByVal MatDate As Date, ByVal AccDate As Date, ByVal FXDate As Date, ByVal KindfFX As Double, ByVal FwdPtBnk As Double, ByVal FIID As String, ByVal FwdPt As Decimal, ByVal FwdPtClient As Decimal, ByVal FwdPointBnk As Decimal, ByVal DealRate As Decimal, ByVal dbpurchasecost As Decimal, ByVal SettleBnkAmt As Double, ByVal WSProfit As Double, ByVal SettleCurr As String, ByVal StockCode As String, ByVal p21 As String, ByVal Remarks As String, ByVal DateTime As Date, ByVal KeyInBy As String, ByVal ParcelID As String, ByVal p26 As Boolean, ByVal AutoSettle As String, ByVal p28 As Boolean, ByVal HedgeTagKey As String, ByVal MasterBuyID As String, ByVal ValCode As String, ByVal OpenRefNo As String, ByVal PurchaseDate As Date, ByVal RefNo As String, ByVal RefRateClose As Decimal, ByVal DeliverFX As Integer) Implements IProcessingService.RecreateFWDEvent
         End Sub
 
-        Public Sub ReverseRepoToCshEvent(ByVal TrnCode As String, ByVal Currency As String, ByVal SearchSecurityCode As String, ByVal PlacementDate As Date, ByVal ValueDate As Date, ByVal Maturity As Date, ByVal StockCode As String, ByVal SecurityCode As String, ByVal IntRate As String, ByVal Qty As Double, ByVal CustodianCPCode As String, ByVal SourceBankAcc As String, ByVal PayType As String, ByVal KeyInBy As String, ByVal AccDate As Date, ByVal BackDate As Date, ByVal BackDate2 As Date, ByVal AutoSettle As String, ByVal AutoSettleInt As Double, ByVal p19 As String, ByVal TotalNominalUnitAmount As Double, ByVal IsRepo As Boolean, ByVal DTCollateral As DataTable, ByVal DTMargin As DataTable, ByVal Threshold As Double) Implements IProcessingService.ReverseRepoToCshEvent
-            SaveSent(DTCollateral)
-            SaveSent(DTMargin)
+        Public Sub ReverseRepoToCshEvent(ByVal TrnCode As String, ByVal Currency As String, ByVal SearchSecurityCode As String, ByVal PlacementDate As Date, ByVal ValueDate As Date, ByVal Maturity As Date, ByVal StockCode As String, ByVal SecurityCode As String, ByVal IntRate As String, ByVal Qty As Double, ByVal CustodianCPCode As String, ByVal SourceBankAcc As String, ByVal PayType As String, ByVal KeyInBy As String, ByVal AccDate As Date, ByVal BackDate As Boolean, ByVal BackDate2 As Boolean, ByVal AutoSettle As String, ByVal AutoSettleInt As Double, ByVal p19 As String, ByVal TotalNominalUnitAmount As Double, ByVal IsRepo As Boolean, ByVal DTCollateral As DataTable, ByVal DTMargin As DataTable, ByVal Threshold As Double) Implements IProcessingService.ReverseRepoToCshEvent
+            ' The deal booked as the screen sends it: Currency carries the fund, StockCode the financial institution and
+            ' SecurityCode the currency; SearchSecurityCode (TYPE*CCY*CP) is the cash security dealt. One cash event, its
+            ' facility (haircut, threshold) named by the event's ParcelID, the bonds frozen as its collateral, and the
+            ' margin journals sent (by GL key) moved to the new facility.
+            Dim sTrnID As String = Store.NextNo(TrnCode)
+            Dim sFacilityID As String = Store.NextNo("FAC")
+            Store.Insert("BoAAAPositionTrn", "qEventTrxID", sTrnID, "qTrnCode", TrnCode, "qFundCode", Currency, "qStockCode", SearchSecurityCode, "qCPCode", StockCode, "SettCurrency", SecurityCode,
+                         "TradeDate", PlacementDate, "ValueDate", ValueDate, "AccDate", AccDate, "MaturityDate", Maturity, "TranYTM", IntRate, "UnitFaceValue", Qty, "qBankAccNo", SourceBankAcc,
+                         "ParcelID", sFacilityID, "fTranRefPrice", Threshold, "Remarks", PayType, "KeyInBy", KeyInBy, "KeyInDate", Date.Now)
+            Store.Insert("BoCshFacilityTrn", "qFacilityID", sFacilityID, "qEventTrxID", sTrnID, "qFundCode", Currency, "HairCut", TotalNominalUnitAmount, "Threshold", Threshold,
+                         "CustodianCode", CustodianCPCode, "AutoSettle", AutoSettle, "AutoSettleInt", AutoSettleInt, "IsRepo", IsRepo)
+            If DTCollateral IsNot Nothing Then
+                For Each bond As DataRow In DTCollateral.Rows
+                    Store.Insert("BoCshCollateralMstTrn", "qFacilityID", sFacilityID, "qFundCode", Currency, "qMasterID", bond("qMasterID"), "qStockCode", bond("qStockCode"),
+                                 "FaceValue", bond("FaceValue"), "LastMarketValue", bond("LastMarketValue"), "TradeDate", PlacementDate)
+                Next
+            End If
+            If DTMargin IsNot Nothing Then
+                For Each margin As DataRow In DTMargin.Rows
+                    If Store.Find("GLKey", "BoAAAManualJournalTrn", "GLKey", margin("GLKey")) IsNot Nothing Then Upsert("BoAAAManualJournalTrn", 1, "GLKey", margin("GLKey"), "qFacilityId", sFacilityID)
+                Next
+            End If
         End Sub
 
         Public Sub ReverseUpliftment(ByVal qMasterID As String) Implements IProcessingService.ReverseUpliftment

@@ -147,7 +147,7 @@ Namespace Services
         End Function
 
         Public Function GetReverseRepoREdata(ByVal PlacementDate As Date, ByVal FundCode As String, ByVal Producttype As String) As DsProBndBo.ReverseRepoREListingDataDataTable Implements IRadarBondService.GetReverseRepoREdata
-            Return Filtered(New DsProBndBo.ReverseRepoREListingDataDataTable, "qFundCode", FundCode)
+            Return ReverseRepoDeals(PlacementDate, FundCode, Producttype)
         End Function
 
         Public Function GetRoundBond(ByVal Allc As Integer) As Double Implements IRadarBondService.GetRoundBond
@@ -211,6 +211,42 @@ Namespace Services
 
         Public Sub UploadBoBndbyTranID(ByVal qBndTrnID As Date, ByVal TradeBlockBOUpload As String) Implements IRadarBondService.UploadBoBndbyTranID
         End Sub
+
+        ''' <summary>
+        ''' The fund's repo deals of the transaction code (as ProcessingService.ReverseRepoToCshEvent books them) running on
+        ''' the placement date and not reversed: the deal, its facility and threshold (in %), the value of the bonds frozen for
+        ''' it when booked and at their market price now (units x price, as the deal sends them), and its margin journals.
+        ''' </summary>
+        Private Function ReverseRepoDeals(ByVal PlacementDate As Date, ByVal FundCode As String, ByVal TrnCode As String) As DsProBndBo.ReverseRepoREListingDataDataTable
+            Dim result As New DsProBndBo.ReverseRepoREListingDataDataTable
+            For Each column As String In {"qEventTrxID", "qCPCode", "SettCurrency", "qFacilityID"}
+                result.Columns.Add(column, GetType(String))
+            Next
+            For Each column As String In {"Rate", "Amount", "Threshold", "TotalCollateralValue", "NewMarketValue", "TotalNetMarginValue"}
+                result.Columns.Add(column, GetType(Decimal))
+            Next
+            result.Columns.Add("MaturityDate", GetType(Date))
+            Dim deals As DataTable = Table("BoAAAPositionTrn")
+            For Each deal As DataRow In deals.Select().Where(Function(r) Matches(r, {"qFundCode", FundCode, "qTrnCode", TrnCode}) AndAlso Not (deals.Columns.Contains("ReversalFlag") AndAlso Text(r("ReversalFlag")) = "1") AndAlso InRange(r, "TradeDate", Date.MinValue, PlacementDate) AndAlso Not InRange(r, "MaturityDate", Date.MinValue, PlacementDate)).ToArray()
+                Dim facility As String = Text(deal("ParcelID"))
+                Dim frozen As DataRow() = Table("BoCshCollateralMstTrn").Select().Where(Function(c) Matches(c, {"qFacilityID", facility})).ToArray()
+                Dim margins As DataRow() = Table("BoAAAManualJournalTrn").Select().Where(Function(m) Matches(m, {"qFacilityId", facility})).ToArray()
+                Dim row As DataRow = result.NewRow()
+                For Each column As String In {"qEventTrxID", "qCPCode", "SettCurrency", "MaturityDate"}
+                    row(column) = ToType(deal(column), result.Columns(column).DataType)
+                Next
+                row("qFacilityID") = facility
+                row("Rate") = ToType(deal("TranYTM"), GetType(Decimal))
+                row("Amount") = ToType(deal("UnitFaceValue"), GetType(Decimal))
+                row("Threshold") = CDec(Val(Text(deal("fTranRefPrice")))) * 100
+                row("TotalCollateralValue") = frozen.Sum(Function(c) CDec(Val(Text(c("LastMarketValue")))))
+                row("NewMarketValue") = frozen.Sum(Function(c) CDec(Val(Text(c("FaceValue")))) * CDec(Val(Desc("MarketPrice", "sp_GetReverseRepoBondView", "qMasterID", Text(c("qMasterID"))))))
+                row("TotalNetMarginValue") = margins.Sum(Function(m) CDec(Val(Text(m("Amount")))))
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
+        End Function
 
     End Class
 

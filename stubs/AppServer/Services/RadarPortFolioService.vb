@@ -181,11 +181,31 @@ Namespace Services
         End Function
 
         Public Function GetCorpEventAfterSplit(ByVal EventID As String, ByVal TranDate As Date, ByVal DateValue As Date, ByVal BatchFundCode As String, ByVal BatchStockCode As String, ByVal TrnCode As String) As DsProEqtBo.spGetCorpEvtSplitDataDataTable Implements IRadarPortFolioService.GetCorpEventAfterSplit
-            Return ListRows(New DsProEqtBo.spGetCorpEvtSplitDataDataTable, "EventID", KeyOrAll(EventID), "qTrnCode", KeyOrAll(TrnCode))
+            ' The events traded from TranDate to DateValue: each one's original transaction (_Ori) and its split
+            ' lines as saved; an event not split yet has the whole of its original as its one balance line.
+            Dim result As DsProEqtBo.spGetCorpEvtSplitDataDataTable = ListRows(New DsProEqtBo.spGetCorpEvtSplitDataDataTable, "EventID", KeyOrAll(EventID), "qTrnCode", KeyOrAll(TrnCode), "qFundCode", KeyOrAll(BatchFundCode), "qStockCode", KeyOrAll(BatchStockCode))
+            For Each row As DataRow In result.Select()
+                If Not InRange(row, "TradeDate", TranDate, DateValue) Then result.Rows.Remove(row)
+            Next
+            For Each ori As DataRow In result.Select().Where(Function(r) Same(r("SplitType"), "_Ori")).ToArray()
+                If result.Select().Any(Function(r) Same(r("EventID"), Text(ori("EventID"))) AndAlso Not Same(r("SplitType"), "_Ori")) Then Continue For
+                Dim balance As DataRow = result.NewRow()
+                balance.ItemArray = ori.ItemArray
+                balance("SplitType") = "_Balance"
+                result.Rows.Add(balance)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCorpEvtSplitList(ByVal TranDate As Date, ByVal TrnCode As String, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.v_BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetCorpEvtSplitList
-            Return ListRows(New DsProGenBo.v_BoAAAPositionTrnDataTable, "qTrnCode", KeyOrAll(TrnCode), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            ' The events of the trade date chosen.
+            Dim result As DsProGenBo.v_BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.v_BoAAAPositionTrnDataTable, "qTrnCode", KeyOrAll(TrnCode), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            For Each row As DataRow In result.Select()
+                If Not InRange(row, "TradeDate", TranDate, TranDate) Then result.Rows.Remove(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetDailyTrialBalancebyTBDateqFundCodeGLCode(ByVal EndDate As Date, ByVal FundCode As String, ByVal GLCode As String) As DsProGenBo.BoAAADailyTrialBalanceMstDataTable Implements IRadarPortFolioService.GetDailyTrialBalancebyTBDateqFundCodeGLCode
@@ -475,7 +495,45 @@ Namespace Services
         End Function
 
         Public Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal arg4 As Boolean, ByVal arg5 As Boolean) As Boolean Implements IRadarPortFolioService.SaveSplitCorpEvtTrn
-            Save(DTSO)
+            ' The rows come as the screen holds them (not marked changed). A split (arg4) sends each event's balance
+            ' and new lines: they replace the lines stored for the event, booked on AccDate (with the remarks
+            ' entered, the batch sends none), and the event's transaction is marked split (qTranMethod 1). An edit
+            ' sends the original (_Ori) rows with their counterparty and contract note changed.
+            Dim store As DataTable = Table(DTSO.TableName)
+            For Each sEventID As String In DTSO.Rows.Cast(Of DataRow).Select(Function(r) Text(r("EventID"))).Distinct().ToArray()
+                Dim ori As DataRow = store.Select().FirstOrDefault(Function(r) Same(r("EventID"), sEventID) AndAlso Same(r("SplitType"), "_Ori"))
+                If ori Is Nothing Then Return False
+                If arg4 Then
+                    For Each line As DataRow In store.Select().Where(Function(r) Same(r("EventID"), sEventID) AndAlso Not Same(r("SplitType"), "_Ori")).ToArray()
+                        store.Rows.Remove(line)
+                    Next
+                End If
+                For Each sent As DataRow In DTSO.Rows.Cast(Of DataRow).Where(Function(r) Same(r("EventID"), sEventID))
+                    Dim target As DataRow = ori
+                    If arg4 Then
+                        target = store.NewRow()
+                        target.ItemArray = ori.ItemArray
+                    End If
+                    For Each column As DataColumn In DTSO.Columns
+                        If store.Columns.Contains(column.ColumnName) AndAlso Not IsDBNull(sent(column)) Then target(column.ColumnName) = ToType(sent(column), store.Columns(column.ColumnName).DataType)
+                    Next
+                    If arg4 Then
+                        target("AccDate") = ToType(AccDate, store.Columns("AccDate").DataType)
+                        If Not arg5 Then target("Remarks") = mnRemarks
+                        store.Rows.Add(target)
+                    End If
+                Next
+                For Each trn As DataRow In Table("v_BoAAAPositionTrn").Select().Where(Function(r) Same(r("qEventTrxID"), sEventID))
+                    If arg4 Then
+                        trn("qTranMethod") = "1"
+                    Else
+                        trn("qCPCode") = ori("qCPCode")
+                        trn("ContractNote") = ori("ContractNote")
+                    End If
+                Next
+            Next
+            store.AcceptChanges()
+            Table("v_BoAAAPositionTrn").AcceptChanges()
             Return True
         End Function
 

@@ -143,19 +143,90 @@ Namespace Services
             Return Rows(New dsClReportWizard._ReportWizardTreeDataTable)
         End Function
 
+        ''' <summary>The support export jobs of this run, by job id (their workbooks are in the file store's SupportExport folder).</summary>
+        Private Shared ReadOnly s_SupportJobs As New Dictionary(Of String, ExportSupportJobStatus)
+
+        ''' <summary>
+        ''' Writes the fund's support data for the period (ExportSupportData) as a workbook, a sheet per
+        ''' table, at once: the job answers COMPLETED with the file's name, or FAILED with the reason.
+        ''' </summary>
         Public Function StartExportSupportJob(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String, ByVal sStartedBy As String) As ExportSupportJobStatus Implements IRadarReportService.StartExportSupportJob
-            Return New ExportSupportJobStatus With {.JobId = Guid.NewGuid().ToString("N"), .Status = "QUEUED"}
+            Dim status As New ExportSupportJobStatus With {.JobId = Guid.NewGuid().ToString("N")}
+            Try
+                If Find("qFundCode", "aaAAAFundSdf", "qFundCode", If(v_sFundCode, "")) Is Nothing Then Throw New ArgumentException("Fund '" & v_sFundCode & "' is not found.")
+                Dim fileName As String = "SupportExport_" & v_sFundCode & "_" & v_dtValDate.ToString("yyyyMMdd") & "_" & status.JobId.Substring(0, 8) & ".xlsx"
+                Using wb As New ClosedXML.Excel.XLWorkbook(), stream As New IO.MemoryStream()
+                    For Each dt As DataTable In ExportSupportData(v_sFundCode, v_dtLstValDate, v_dtValDate, g_CurrentCompanyID).Tables
+                        Dim ws = wb.AddWorksheet(dt.TableName)
+                        For c As Integer = 0 To dt.Columns.Count - 1
+                            ws.Cell(1, c + 1).Value = dt.Columns(c).ColumnName
+                            For r As Integer = 0 To dt.Rows.Count - 1
+                                ws.Cell(r + 2, c + 1).Value = If(Text(dt.Rows(r)(c)), "")
+                            Next
+                        Next
+                    Next
+                    wb.SaveAs(stream)
+                    Files.Write("SupportExport", fileName, stream.ToArray())
+                End Using
+                status.Status = "COMPLETED"
+                status.FileName = fileName
+                status.Message = "Support export of " & v_sFundCode & " completed."
+            Catch ex As Exception
+                status.Status = "FAILED"
+                status.ErrorMessage = ex.Message
+            End Try
+            SyncLock s_SupportJobs
+                s_SupportJobs(status.JobId) = status
+            End SyncLock
+            Return status
         End Function
 
         Public Function GetExportSupportJobStatus(ByVal sJobId As String) As ExportSupportJobStatus Implements IRadarReportService.GetExportSupportJobStatus
-            Return New ExportSupportJobStatus With {.JobId = sJobId, .Status = "FAILED", .ErrorMessage = "The support export is not produced by the server stand-in."}
+            SyncLock s_SupportJobs
+                If sJobId IsNot Nothing AndAlso s_SupportJobs.ContainsKey(sJobId) Then Return s_SupportJobs(sJobId)
+            End SyncLock
+            Return New ExportSupportJobStatus With {.JobId = sJobId, .Status = "FAILED", .ErrorMessage = "Support export job " & sJobId & " is not found."}
         End Function
 
+        ''' <summary>Deletes the job's workbook and forgets the job.</summary>
         Public Sub CleanupExportSupportJobFile(ByVal jobId As String, ByVal g_CurrentCompanyID As String) Implements IRadarReportService.CleanupExportSupportJobFile
+            SyncLock s_SupportJobs
+                If jobId Is Nothing OrElse Not s_SupportJobs.ContainsKey(jobId) Then Return
+                If Not String.IsNullOrEmpty(s_SupportJobs(jobId).FileName) Then Files.Remove("SupportExport", s_SupportJobs(jobId).FileName)
+                s_SupportJobs.Remove(jobId)
+            End SyncLock
         End Sub
 
+        ''' <summary>
+        ''' The fund's support data, a table per sheet the client names, in its order: the static of the
+        ''' securities held or traded and of the fund, the positions on either date, the transactions
+        ''' after the last valuation date up to the valuation date, the unit prices on either date, the
+        ''' journals, NAV and settlements of the period, and the trial balance on either date.
+        ''' </summary>
         Public Function ExportSupportData(ByVal v_sFundCode As String, ByVal v_dtLstValDate As Date, ByVal v_dtValDate As Date, ByVal g_CurrentCompanyID As String) As DataSet Implements IRadarReportService.ExportSupportData
-            Return New DataSet("ExportSupportData")
+            Dim onEither As Func(Of String, Func(Of DataRow, Boolean)) = Function(column) Function(r) Same(r("qFundCode"), v_sFundCode) AndAlso (InRange(r, column, v_dtValDate, v_dtValDate) OrElse InRange(r, column, v_dtLstValDate, v_dtLstValDate))
+            Dim inPeriod As Func(Of String, Func(Of DataRow, Boolean)) = Function(column) Function(r) Same(r("qFundCode"), v_sFundCode) AndAlso InRange(r, column, v_dtLstValDate.AddDays(1), v_dtValDate)
+            Dim master As DataTable = SupportTable("MasterHistory", "BoAAAPositionMstHst", onEither("HistoryDate"), "HistoryDate")
+            Dim tran As DataTable = SupportTable("Transaction", "BoAAAPositionTrn", inPeriod("AccDate"), "AccDate")
+            Dim stocks As New HashSet(Of String)(master.Rows.Cast(Of DataRow).Concat(tran.Rows.Cast(Of DataRow)).Select(Function(r) Text(r("qStockCode"))), StringComparer.OrdinalIgnoreCase)
+            Dim result As New DataSet("ExportSupportData")
+            result.Tables.Add(SupportTable("SecurityStatic", "aaAAASecuritySdf", Function(r) stocks.Contains(Text(r("qStockCode"))), "qStockCode"))
+            result.Tables.Add(SupportTable("FundStatic", "aaAAAFundSdf", Function(r) Same(r("qFundCode"), v_sFundCode), ""))
+            result.Tables.Add(master)
+            result.Tables.Add(tran)
+            result.Tables.Add(SupportTable("UnitPricing", "BoAAAUPricingTrn", onEither("qValDate"), "qValDate"))
+            result.Tables.Add(SupportTable("Journal", "BoAAAManualJournalTrn", inPeriod("AccDate"), "AccDate"))
+            result.Tables.Add(SupportTable("NAV", "BoAAANavTwrrHst", inPeriod("ValueDate"), "ValueDate"))
+            result.Tables.Add(SupportTable("Settlement", "BoAAASettlementTrn", inPeriod("AccDate"), "AccDate"))
+            result.Tables.Add(SupportTable("TB", "BoAAADailyTrialBalanceMst", onEither("TBDate"), "TBDate"))
+            Return result
+        End Function
+
+        ''' <summary>The rows of the store's table that the condition accepts, in the sort column's order, under the sheet's name.</summary>
+        Private Function SupportTable(ByVal sheet As String, ByVal tableName As String, ByVal condition As Func(Of DataRow, Boolean), ByVal sort As String) As DataTable
+            Dim result As DataTable = RowsWhere(Table(tableName).Clone(), condition, sort)
+            result.TableName = sheet
+            Return result
         End Function
 
         ''' <summary>The reports (qRepID, RepDesc) that no report group of the tree holds (the tree's AWT_AW_ID keeps the report ID).</summary>

@@ -170,7 +170,8 @@ Namespace Services
         End Function
 
         Public Function GetTranByEventID(ByVal qEventTrxID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTranByEventID
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qEventTrxID", KeyOrAll(qEventTrxID))
+            ' The transaction in the columns of its typed table only, as the contra trade screen copies it column by column into a new typed row.
+            Return Rows(New DsProGenBo.BoAAAPositionTrnDataTable, "qEventTrxID", KeyOrAll(qEventTrxID))
         End Function
 
         Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal arg4 As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode
@@ -178,8 +179,14 @@ Namespace Services
         End Function
 
         Public Function GetTransactionDataByPurchaseDate_ContraTrade(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal PurchaseDate As Date, ByVal TradeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByPurchaseDate_ContraTrade
-            ' The purchases (SP) of the fund, stock and broker traded from the purchase date up to the sale's trade date.
-            Return FilteredBetween(New DsProGenBo.BoAAAPositionTrnDataTable, "TradeDate", PurchaseDate, TradeDate, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "qTrnCode", "SP")
+            ' The purchases (SP) of the fund, stock and broker traded from the purchase date up to the sale's trade date,
+            ' less those tagged to a sale already (ContraTrade 1).
+            Dim result As DsProGenBo.BoAAAPositionTrnDataTable = FilteredBetween(New DsProGenBo.BoAAAPositionTrnDataTable, "TradeDate", PurchaseDate, TradeDate, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "qTrnCode", "SP")
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not IsDBNull(row("ContraTrade")) AndAlso CInt(row("ContraTrade")) = 1 Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetTransactionView(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal arg6 As String, ByVal arg7 As String, ByVal arg8 As String, ByVal arg9 As Integer, ByVal Query As String) As DataTable Implements ITransactionService.GetTransactionView
