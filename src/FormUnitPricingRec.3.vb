@@ -108,14 +108,14 @@ Partial Public Class FormUnitPricingRec
 
             ' Like without wildcard characters matches only the whole text, so each row name must
             ' be spelled exactly as listed.
-            If GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Rebate Method" Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Benchmark Index" _
+            If Not (GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Rebate Method" Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Benchmark Index" _
                 Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Fee Calc. Method" Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Perf. Fee Calc. Method" _
                 Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Unit Creation Method" Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Tax Calc. Method" _
                 Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Distribution Status" Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Publish Price Round Option" _
-                Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "CRCN FX GnL in Class Fund" Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Ovr. HWM Date" Then
+                Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "CRCN FX GnL in Class Fund" Or GridView5.GetRowCellValue(e.RowHandle, "Items") Like "Ovr. HWM Date") Then
 
-                ' A listed row whose value is not numeric is set back to 0 and the method returns
-                ' without saving.
+                ' An unlisted row (the listed ones hold codes, text or dates) whose value is not
+                ' numeric is set back to 0 and the method returns without saving.
                 If Not IsNumeric(GridView5.GetRowCellValue(e.RowHandle, "Value")) Then
                     MsgBox("Please key in number for " & GridView5.GetRowCellValue(e.RowHandle, "Items") & "!", vbCritical, MYLanguage.Hdr_Error)
                     GridView5.SetRowCellValue(e.RowHandle, "Value", 0)

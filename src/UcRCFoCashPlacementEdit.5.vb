@@ -66,6 +66,8 @@ Partial Public Class UcRCFoCashPlacementEdit
         End If
     End Sub
     Private Function GlobalLimit() As DataTable
+        ' The placements as the grid holds them, with their selection (the grid binds a copy of dt).
+        Dim dt As DataTable = GridControl1.DataSource
         Dim ConcenGlobalLimit As New RS_RadarCash.DsProCshBo.sp_GenGlobalLimitDataTable
         ConcenGlobalLimit = FendarenServices.RadarCashService.GetGlobalLimit(FendarenServices.UtilityService.GetBoBizDate(0, 0))
         ' Overall deposits are current holdings plus the new amount of each selected placement
@@ -93,7 +95,7 @@ Partial Public Class UcRCFoCashPlacementEdit
 
         ' Groups that appear only among the selected placements have no holdings row, so their
         ' share comes from the selected amounts alone.
-        For Each dr As RS_CashService.DsProCshFo.FoCshPositionTrnRow In dt.Rows
+        For Each dr As DataRow In dt.Rows
             If dr("Selection") = True And Not TempDt.Rows.Contains(dr("qIssuerGrpCode")) Then
                 Dim newrow As DataRow = TempDt.NewRow
                 newrow("qIssuerGrpCode") = dr("qIssuerGrpCode")

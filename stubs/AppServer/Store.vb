@@ -361,14 +361,19 @@ Public Module Store
         Return If(Find("S_Value", "_Setting", "S_Name", name), "")
     End Function
 
-    ''' <summary>The next running number of the prefix: the prefix and eight digits.</summary>
+    ''' <summary>The next running number of the prefix: the prefix and eight digits, skipping a number
+    ''' that a stored row already holds (the sample data's).</summary>
     Public Function NextNo(ByVal prefix As String) As String
         SyncLock s_Lock
             Dim n As Integer = 0
             s_RunNo.TryGetValue(prefix, n)
-            n += 1
+            Dim no As String
+            Do
+                n += 1
+                no = prefix & n.ToString("00000000")
+            Loop While s_Data.Tables.Cast(Of DataTable).Any(Function(t) t.Columns.Cast(Of DataColumn).Any(Function(c) c.DataType Is GetType(String) AndAlso t.Rows.Cast(Of DataRow).Any(Function(r) r.RowState <> DataRowState.Deleted AndAlso String.Equals(TryCast(r(c), String), no))))
             s_RunNo(prefix) = n
-            Return prefix & n.ToString("00000000")
+            Return no
         End SyncLock
     End Function
 

@@ -19,7 +19,8 @@ Public Class BondOrderScreensTests
     Public Sub BondOrderAllocatesFundsChecksTheirLimitsAndSavesTheOrders()
         SignIn()
         Dim UC As New ObreRo.UCRBBondOrder
-        Dim units As Double = 1000000 + New Random().Next(1, 99999)
+        ' Whole hundreds of units: at 98.5 no half cent is left for the screen and the test to round apart.
+        Dim units As Double = 1000000 + New Random().Next(1, 999) * 100
         Dim overLimit As Double = 6000000 + New Random().Next(1, 99999)
         Dim stockName As String = Nothing, saveMessages As String() = Nothing
         Dim values As New List(Of Object)

@@ -71,4 +71,54 @@ Public Class FundFeeScreensTests
         Assert.Equal("M", frequency)
     End Sub
 
+    ' The Formula button of a fee calculated by formula: the designer lists the server's parameters
+    ' and functions and keeps no blank formula; a formula built from them comes back to the fee,
+    ' which is saved with the parameters its formula uses.
+    <Fact>
+    Public Sub FundFeeFormulaIsBuiltInTheDesignerAndSavedWithItsParameters()
+        SignIn()
+        Dim frmFundAccFee As New ObreRo.FormFundAccrualFee("", False)
+        Dim feeType As String = "FX" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim params As String() = Nothing, functions As String() = Nothing, blankKeptOpen As Boolean = False, built As String = Nothing
+        Dim doubleClick = Sub(list As ListBox, item As String)
+                              list.SelectedItem = item
+                              GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+                          End Sub
+        OpenDialog(frmFundAccFee, Sub()
+                                      frmFundAccFee.cmbFundCode.SetMyValue("FUND01")
+                                      frmFundAccFee.cmbFeeType.SetMyValue(feeType)
+                                      frmFundAccFee.cmbFeeCalcMethod.SetMyValue("F")
+                                      frmFundAccFee.cmbCycle.SetMyValue("1")
+                                      frmFundAccFee.cmbFrequency.SetMyValue("D")
+                                      frmFundAccFee.cmbLeapYrMethod.SetMyValue("365")
+                                      WhenShown(Of ObreRo.FormAccEngineFormulaDesigner)(
+                                          Sub(d)
+                                              params = d.ListParam.Items.Cast(Of Object).Select(Function(i) CStr(i)).ToArray()
+                                              functions = d.ListFunction.Items.Cast(Of Object).Select(Function(i) CStr(i)).ToArray()
+                                              Press(d, "BtnSave")
+                                              blankKeptOpen = d.Visible
+                                              doubleClick(d.ListFunction, "dbo.Min(num1,num2)")
+                                              doubleClick(d.ListParam, "@GAV")
+                                              doubleClick(d.ListParam, "@NAV")
+                                              d.mmFormula.SelectedText = "*0.01,500)"
+                                              built = d.mmFormula.Text
+                                              ' The gross value taken out again: only the net value stays a field of the formula.
+                                              d.mmFormula.Text = built.Replace("@GAV", "")
+                                              Press(d, "BtnSave")
+                                          End Sub)
+                                      Press(frmFundAccFee, "btnFormula")
+                                      Press(frmFundAccFee, "btnAdd")
+                                      Answers.Enqueue(DialogResult.Yes)
+                                      Press(frmFundAccFee, "btnSave")
+                                  End Sub)
+        Assert.Equal({"@NAV", "@GAV"}, params)
+        Assert.Equal({"dbo.Min(num1,num2)"}, functions)
+        Assert.True(blankKeptOpen)
+        Assert.Equal("dbo.Min(@GAV@NAV*0.01,500)", built)
+        Dim saved As DataRow = AppServer.Store.Table("BoAAAFeeAccrualSdf").Select("qFeeType = '" & feeType & "'").Single()
+        Assert.Equal("dbo.Min(@NAV*0.01,500)", CStr(saved("Formula")))
+        Assert.Equal("@NAV", CStr(saved("FormulaField")))
+        Assert.Equal("F", CStr(saved("FeeCalcMethod")))
+    End Sub
+
 End Class

@@ -315,4 +315,76 @@ Public Class PricingAndCashServiceScreensTests
         Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
     End Sub
 
+    ' PORTFOLIO > Transaction Approval > Delegate: the user's delegations are listed; a new one is
+    ' offered the approval limit of its class and company and refuses an amount above it; once saved
+    ' it is listed, and one deleted is reversed on the server and leaves the list. Approved
+    ' Transactions lists the user's approvals of the date not reversed; one reversed leaves it.
+    <Fact>
+    Public Sub DelegatedLimitIsCappedSavedListedAndReversedAndAnApprovalReversed()
+        SignIn()
+        Dim uc As New UcRPTranApproval
+        Dim before As List(Of String) = Nothing, afterNew As List(Of String) = Nothing, afterDelete As List(Of String) = Nothing
+        Dim offered As String = Nothing, capped As String = Nothing, newID As String = Nothing
+        Dim approvals As List(Of String) = Nothing, approvalsAfter As List(Of String) = Nothing
+        Dim ListedIDs = Function(view As GridView) Enumerable.Range(0, view.RowCount).Select(Function(i) CStr(view.GetRowCellValue(i, "qApprovalID"))).ToList()
+        ' A company that approves its transactions within limits (the sample company does not).
+        AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "True")
+        AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApprovalLimit", "S_Value", "True")
+        Try
+            OpenTab(uc, "Transaction Approval", Sub()
+                                                    WhenShown(Of FormLimitDelegateLimitList)(
+                                                        Sub(list)
+                                                            before = ListedIn(list.GridList, "qDELID")
+                                                            WhenShown(Of FormLimitDelegateLimit)(
+                                                                Sub(d)
+                                                                    d.CmbUser.SetMyValue("newuser")
+                                                                    d.CmbCompany.SetMyValue("FDR")
+                                                                    d.CmbCAClass.EditValue = "MMO"
+                                                                    offered = d.TxtLimit.Text
+                                                                    d.TxtLimit.EditValue = "900000"
+                                                                    capped = d.TxtLimit.Text
+                                                                    d.TxtLimit.EditValue = "250000"
+                                                                    Answers.Enqueue(DialogResult.Yes)
+                                                                    d.BtnSave.PerformClick()
+                                                                End Sub)
+                                                            list.BtnNew.PerformClick()
+                                                            afterNew = ListedIn(list.GridList, "qDELID")
+                                                            newID = afterNew.Except(before).Single()
+                                                            list.GridViewList.FocusedRowHandle = afterNew.IndexOf(newID)
+                                                            Answers.Enqueue(DialogResult.Yes)
+                                                            list.BtnDelete.PerformClick()
+                                                            afterDelete = ListedIn(list.GridList, "qDELID")
+                                                        End Sub)
+                                                    uc.BtnDelegate.PerformClick()
+                                                    uc.DtBizDate.DateTime = New Date(2026, 3, 16)
+                                                    WhenShown(Of FormRPTranApprovedTranList)(
+                                                        Sub(approved)
+                                                            approvals = ListedIDs(approved.GridViewTran)
+                                                            approved.GridViewTran.FocusedRowHandle = 0
+                                                            Answers.Enqueue(DialogResult.Yes)
+                                                            GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(approved.GridBtnAction, New Object() {approved.GridBtnAction, New Controls.ButtonPressedEventArgs(approved.GridBtnAction.Buttons(0))})
+                                                            approvalsAfter = ListedIDs(approved.GridViewTran)
+                                                        End Sub)
+                                                    uc.BtnApprovedTran.PerformClick()
+                                                End Sub)
+        Finally
+            AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "False")
+            AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApprovalLimit", "S_Value", "False")
+        End Try
+        Assert.Contains("DEL00000001", before)
+        Assert.Equal(800000.0, CDbl(offered))
+        Assert.Contains(MainMdl.MYLanguage.Str_DelegationAmtCannotMoreThanApprovalLimit, Messages)
+        Assert.Equal(800000.0, CDbl(capped))
+        Assert.DoesNotContain(newID, afterDelete)
+        Assert.Contains("DEL00000001", afterDelete)
+        Dim stored As DataRow = AppServer.Store.Table("_Limit_DelegationHst").Select("qDELID = '" & newID & "'").Single()
+        Assert.Equal({"admin", "newuser", "MMO", "FDR", "APPROVAL"}, {CStr(stored("FromUser")), CStr(stored("ToUser")), CStr(stored("ComplianceAssetClass")), CStr(stored("qCompanyID")), CStr(stored("TypeOfLimit"))})
+        Assert.Equal(250000.0, CDbl(stored("DelegationAmt")))
+        Assert.True(CBool(AppServer.Store.ToType(stored("ReversalFlag"), GetType(Boolean))))
+        Assert.Equal({"APR90000001"}, approvals.ToArray())
+        Assert.Contains(MainMdl.MYLanguage.Str_ApprovalReversed, Messages)
+        Assert.Empty(approvalsAfter)
+        Assert.True(CBool(AppServer.Store.ToType(AppServer.Store.Table("FoAAAApprovalTrn").Select("qApprovalID = 'APR90000001'").Single()("ReversalFlag"), GetType(Boolean))))
+    End Sub
+
 End Class

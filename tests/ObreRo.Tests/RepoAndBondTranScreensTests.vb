@@ -96,4 +96,90 @@ Public Class RepoAndBondTranScreensTests
         Assert.Equal(total, totalShown)
     End Sub
 
+    <Fact>
+    Public Sub ReverseRepoFormsChangeTheThresholdAndFrozenBondsTopUpTheMarginAndReverseTheDeal()
+        SignIn()
+        Dim _uc As New ObreRo.UCRCBoReverseRepoList
+        Dim thresholds As List(Of String) = Nothing, frozen As List(Of String) = Nothing, listed As String() = Nothing, margins As List(Of String) = Nothing, marginsLeft As List(Of String) = Nothing
+        OpenTab(_uc, "Reverse Repo Screen", Sub()
+                                                ' A repo on FUND06's two bonds, booked as the screen books it (threshold 5 %).
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND06")
+                                                Dim view = CType(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcRR").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                view.SetRowCellValue(0, "sendFreezeUnit", 1000000D)
+                                                view.SetRowCellValue(1, "sendFreezeUnit", 400000D)
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbCurrency").SetMyValue("MYR")
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFI").SetMyValue("RRFI01")
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbSourceBankAcc").SetMyValue("RRACC0601")
+                                                Find(Of DevExpress.XtraEditors.CalcEdit)(_uc, "ceAmount").Value = 1000000D
+                                                Find(Of DevExpress.XtraEditors.CalcEdit)(_uc, "ceRate").Value = 3.2D
+                                                Answers.Enqueue(DialogResult.OK)
+                                                Press(_uc, "btnSave")
+                                                ' Threshold control: the deal's threshold raised to 7.5 % and listed again.
+                                                WhenShown(Of ObreRo.FormRPReverseRepoThreshold)(Sub(f)
+                                                                                                    Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND06")
+                                                                                                    Press(f, "btnRefresh")
+                                                                                                    Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcRecord")
+                                                                                                    Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                                                                    gv.SetRowCellValue(0, "Threshold", 7.5D)
+                                                                                                    gv.SelectRow(0)
+                                                                                                    Press(f, "btnUpdate")
+                                                                                                    thresholds = ListedIn(grid, "Threshold")
+                                                                                                End Sub)
+                                                Press(_uc, "btnThreshold")
+                                                ' Freeze control: the first bond's frozen units cut to 800,000, the second one released.
+                                                WhenShown(Of ObreRo.FormRPReverseRepoFreezeEdit)(Sub(f)
+                                                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND06")
+                                                                                                     Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcRR")
+                                                                                                     Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                                                                     gv.SetRowCellValue(0, "FreezeUnit", 800000D)
+                                                                                                     gv.SetRowCellValue(1, "Select", False)
+                                                                                                     Answers.Enqueue(DialogResult.No)
+                                                                                                     Press(f, "btnUpdate")
+                                                                                                     frozen = ListedIn(grid, "qMasterID").Zip(ListedIn(grid, "FreezeUnit"), Function(m, u) m & " " & CDbl(u)).ToList()
+                                                                                                 End Sub)
+                                                Press(_uc, "btnFreezeControl")
+                                                ' The listing: a margin call of nothing is refused; a top-up and a clawback are booked and listed
+                                                ' as the deal's margins; the deal is reversed and no longer listed.
+                                                WhenShown(Of ObreRo.FormRPReverseRepoListing)(Sub(f)
+                                                                                                  Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode")
+                                                                                                  fund.SetMyValue("FUND06")
+                                                                                                  Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcRecord")
+                                                                                                  listed = {ListedIn(grid, "qCPCode")(0), CStr(CDbl(ListedIn(grid, "Threshold")(0))), CStr(CDbl(ListedIn(grid, "TotalCollateralValue")(0)))}
+                                                                                                  Press(f, "btnTopUp")
+                                                                                                  Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtRemark").Text = "Margin call"
+                                                                                                  For Each amount As Decimal In {250000D, -50000D}
+                                                                                                      Find(Of DevExpress.XtraEditors.CalcEdit)(f, "ceTopUp").Value = amount
+                                                                                                      Answers.Enqueue(DialogResult.OK)
+                                                                                                      Press(f, "btnTopUp")
+                                                                                                  Next
+                                                                                                  ' The top-up reversed from the deal's margin record, then listed again.
+                                                                                                  WhenShown(Of ObreRo.FormRPMarginListing)(Sub(m)
+                                                                                                                                               margins = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(m, "gcRecord"), "Amount")
+                                                                                                                                               Answers.Enqueue(DialogResult.Yes)
+                                                                                                                                               Press(m, "btnReverse")
+                                                                                                                                           End Sub)
+                                                                                                  DoubleClickGrid(grid)
+                                                                                                  WhenShown(Of ObreRo.FormRPMarginListing)(Sub(m) marginsLeft = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(m, "gcRecord"), "Amount"))
+                                                                                                  DoubleClickGrid(grid)
+                                                                                                  Answers.Enqueue(DialogResult.No)
+                                                                                                  Press(f, "btnReverse")
+                                                                                                  fund.SetMyValue("")
+                                                                                                  fund.SetMyValue("FUND06")
+                                                                                              End Sub)
+                                                Press(_uc, "btnEdit")
+                                            End Sub)
+        Assert.Equal({"7.5"}, thresholds.Select(Function(t) CStr(CDbl(t))).ToArray())
+        Assert.Equal({"RRB0000601 800000"}, frozen.ToArray())
+        ' Listed again with the new threshold and the 800,000 units still frozen at 101.25.
+        Assert.Equal({"RRFI01", "7.5", "81000000"}, listed)
+        Assert.Equal({250000D, -50000D}, margins.Select(Function(a) CDec(a)).ToArray())
+        Assert.Equal({-50000D}, marginsLeft.Select(Function(a) CDec(a)).ToArray())
+        ' (The freeze and reversal questions, left out here, are answered No.)
+        Dim expected As String() = {"Are you sure to Save the record?", "Reverse Repo Event Done.", "Done", Nothing, "Freeze Control Event Done.", "Please insert Margin Call value.",
+                                    "Confirm the transaction?", "Done", "Confirm the transaction?", "Done", "Reverse the focused record?", "Reverse Done!", Nothing, "Done!"}
+        Assert.Equal(expected, Messages.Take(14).Select(Function(m, i) If(expected(i) Is Nothing, Nothing, m)).ToArray())
+        Assert.StartsWith("There are no any records with REPO - FUND06 - ", Messages(14))
+        Assert.Equal(15, Messages.Count)
+    End Sub
+
 End Class

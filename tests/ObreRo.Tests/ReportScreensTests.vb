@@ -252,6 +252,74 @@ Public Class ReportScreensTests
         Assert.True(IO.File.Exists(FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & rptId & ".xlsx"))
     End Sub
 
+    Private Shared Function SavedUserReport(ByVal column As String) As String
+        Return Convert.ToString(AppServer.Store.Table("aaAAARptWizardTemplateSave").Select("vaRptName = 'UDR_SBL_PARCELS'")(0)(column))
+    End Function
+
+    ' REPORT > Report Wizard, user report: a saved report chosen again shows its title, type, source
+    ' and chosen fields; a save declined stores nothing; saved with a new title it is stored with the
+    ' query built on its fields and reads back; Set Security lists the users, and the editors and
+    ' viewers ticked are stored and shown ticked when it opens again.
+    <Fact>
+    Public Sub ReportWizardSavesAUserReportAndItsSecuritySetting()
+        SignIn()
+        Dim FormUser As New ObreRo.FormRRURWizard
+        Dim restored As String = Nothing, titleAfterNo As String = Nothing, readBack As String = Nothing
+        Dim users As List(Of String) = Nothing, tickedAgain As String = Nothing
+        OpenDialog(FormUser, Sub()
+                                 Find(Of DevExpress.XtraEditors.RadioGroup)(FormUser, "RGRptType").EditValue = "UR"
+                                 Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(FormUser, "WizUR")
+                                 AllControls(wizard).OfType(Of Button)().First(Function(b) b.Visible AndAlso b.Text = wizard.NextText).PerformClick()
+                                 Dim page = Find(Of ObreRo.UCRRReportWiz)(FormUser, "UcrrReportWiz")
+                                 Dim cmbRptName = Find(Of FendarenControls.FendarenLookUpEdit)(page, "cmbRptName")
+                                 Dim txtDesc = Find(Of DevExpress.XtraEditors.TextEdit)(page, "txtDesc")
+                                 Dim listNew = Find(Of ListBox)(page, "ListNew")
+                                 Dim chooseReport = Sub()
+                                                        cmbRptName.PerformClick(cmbRptName.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
+                                                        cmbRptName.ClosePopup()
+                                                        cmbRptName.EditValue = "UDR_SBL_PARCELS"
+                                                    End Sub
+                                 chooseReport()
+                                 restored = txtDesc.Text & "|" & CStr(Find(Of FendarenControls.FendarenLookUpEdit)(page, "cmbRptType").EditValue) & "|" & CStr(Find(Of FendarenControls.FendarenLookUpEdit)(page, "cmbRptTable").EditValue) & "|" & String.Join(",", listNew.Items.Cast(Of Object))
+                                 txtDesc.Text = "SBL Parcels by Fund"
+                                 Answers.Enqueue(DialogResult.No)
+                                 Press(page, "btnSave")
+                                 titleAfterNo = SavedUserReport("vaRptTitle")
+                                 Answers.Enqueue(DialogResult.Yes)
+                                 Press(page, "btnSave")
+                                 WaitUntil(Function() listNew.Items.Count = 0)
+                                 chooseReport()
+                                 readBack = txtDesc.Text & "|" & String.Join(",", listNew.Items.Cast(Of Object))
+
+                                 WhenShown(Of ObreRo.FormRRUSSecuritySetting)(Sub(f)
+                                                                                  Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "grdMain")
+                                                                                  users = ListedIn(grid, "ID")
+                                                                                  Dim dt As DataTable = CType(grid.DataSource, DataTable)
+                                                                                  dt.Select("ID = 'admin'")(0)("Edit") = True
+                                                                                  dt.Select("ID = 'admin'")(0)("View") = True
+                                                                                  dt.Select("ID = 'newuser'")(0)("View") = True
+                                                                                  Answers.Enqueue(DialogResult.Yes)
+                                                                                  Press(f, "btnSave")
+                                                                                  WaitUntil(Function() SavedUserReport("ViewerList") <> "")
+                                                                              End Sub)
+                                 Press(page, "btnSetSecurity")
+                                 WhenShown(Of ObreRo.FormRRUSSecuritySetting)(Sub(f)
+                                                                                  Dim dt As DataTable = CType(Find(Of DevExpress.XtraGrid.GridControl)(f, "grdMain").DataSource, DataTable)
+                                                                                  tickedAgain = String.Join(",", dt.Select("Edit = True").Select(Function(r) CStr(r("ID")))) & "|" & String.Join(",", dt.Select("View = True").Select(Function(r) CStr(r("ID"))))
+                                                                              End Sub)
+                                 Press(page, "btnSetSecurity")
+                             End Sub)
+        Assert.Equal("SBL Parcels||pRptSblParcels|ParcelID,qFundCode,UnitFaceValue", restored)
+        Assert.Equal("SBL Parcels", titleAfterNo)
+        Assert.Equal("SBL Parcels by Fund|ParcelID,qFundCode,UnitFaceValue", readBack)
+        Assert.StartsWith("Select ParcelID,qFundCode,UnitFaceValue From (select ParcelID,", SavedUserReport("nvProcedure"))
+        Assert.Contains("admin", users)
+        Assert.Contains("newuser", users)
+        Assert.Equal("admin", SavedUserReport("EditorList"))
+        Assert.Equal("admin|newuser", SavedUserReport("ViewerList"))
+        Assert.Equal("admin|admin,newuser", tickedAgain)
+    End Sub
+
     ' REPORT > Excel Report 2, Export Support 1: the server's job writes the fund's support data for
     ' the period as a workbook, which is saved where the user chooses; a fund the server does not
     ' know fails the job, and its reason is shown.

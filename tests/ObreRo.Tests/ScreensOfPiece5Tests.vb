@@ -126,6 +126,77 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
         Assert.Empty(Messages)
     End Sub
+
+    ''' <summary>Opens a look-up's list with its Ellipsis button (which loads it) and picks the value.</summary>
+    Private Shared Sub PickFromList(ByVal root As Control, ByVal name As String, ByVal value As Object)
+        Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
+        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
+        combo.ClosePopup()
+        combo.EditValue = value
+    End Sub
+
+    ''' <summary>Types the units and leaves the field.</summary>
+    Private Shared Sub EnterUnits(ByVal frm As Control, ByVal units As String)
+        Dim unit = Find(Of DevExpress.XtraEditors.TextEdit)(frm, "txtUnit")
+        unit.Text = units
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(unit, {EventArgs.Empty})
+    End Sub
+
+    ' SBL > Lending | Borrowing Transaction, New and Edit: a lending beyond the dealer's SBL limit
+    ' (100,000) is refused and its units set back to 0; within it the parcel is booked and listed
+    ' as lent; edited, the parcel is reversed and booked again with the new units, listed in its place.
+    <Fact>
+    Public Sub SblTransactionEnteredWithinTheLimitAndEditedIsListedAgain()
+        SignIn()
+        Dim UC As New UcRSBLTransactionList
+        Dim refusedUnits As String = Nothing, shownForEdit As String = Nothing, firstParcel As String = Nothing
+        Dim listedFirst As DataRow = Nothing, listedAfterEdit As New List(Of String)
+        OpenTab(UC, "Lending | Borrowing Transaction",
+                Sub()
+                    Dim view As GridView = ViewOf(UC, "GridSecLending")
+                    WhenShown(Of FormSBLTransaction)(Sub(f)
+                                                         Find(Of DevExpress.XtraEditors.ComboBoxEdit)(f, "cmbTranType").SelectedIndex = 0
+                                                         PickFromList(f, "cmbFundCode", "FUND03")
+                                                         PickFromList(f, "cmbStockCode", "6888")
+                                                         PickFromList(f, "cmbCP", "CLA01")
+                                                         EnterUnits(f, "150000")
+                                                         refusedUnits = Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtUnit").Text
+                                                         EnterUnits(f, "80000")
+                                                         Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtLendingFeeRate").EditValue = 0.035D
+                                                         Answers.Enqueue(DialogResult.Yes)
+                                                         Press(f, "btnSave")
+                                                     End Sub)
+                    Press(UC, "btnNew")
+                    Dim dt As DataTable = CType(Find(Of GridControl)(UC, "GridSecLending").DataSource, DataTable)
+                    listedFirst = dt.Select("qCPCode = 'CLA01'").Single()
+                    firstParcel = CStr(listedFirst("ParcelID"))
+
+                    FocusRow(view, "ParcelID", firstParcel)
+                    WhenShown(Of FormSBLTransaction)(Sub(f)
+                                                         shownForEdit = Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtUnit").Text & "|" & Find(Of DevExpress.XtraEditors.LookUpEdit)(f, "cmbCP").Text & "|" & Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtLendingFeeRate").Text
+                                                         EnterUnits(f, "90000")
+                                                         Answers.Enqueue(DialogResult.Yes)
+                                                         Press(f, "btnSave")
+                                                     End Sub)
+                    Dim action = CType(view.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+                    GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonPressed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(2))})
+                    dt = CType(Find(Of GridControl)(UC, "GridSecLending").DataSource, DataTable)
+                    For Each row As DataRow In dt.Select("qCPCode = 'CLA01'")
+                        listedAfterEdit.Add(CStr(row("ParcelID")) & "|" & CStr(row("TranType")) & "|" & CDec(row("UnitFaceValue")).ToString("0"))
+                    Next
+                End Sub)
+        Assert.Contains("Cannot lend out more than limit set by compliance.", Messages)
+        Assert.Equal("0", refusedUnits)
+        Assert.Equal("Lending To", CStr(listedFirst("TranType")))
+        Assert.Equal(-80000D, CDec(listedFirst("UnitFaceValue")))
+        Assert.Equal("6888|CLA01", CStr(listedFirst("qStockCode")) & "|" & CStr(listedFirst("qCPCode")))
+        Assert.Equal("80,000.00|CLA01|3.50 %", shownForEdit)
+        Assert.Single(listedAfterEdit)
+        Assert.EndsWith("|Lending To|-90000", listedAfterEdit(0))
+        Assert.NotEqual(firstParcel, listedAfterEdit(0).Split("|"c)(0))
+        Assert.Equal("1", CStr(StoreRows("BoAAAPositionTrn", "ParcelID", firstParcel)(0)("ReversalFlag")))
+        Assert.Equal(0.035D, CDec(StoreRows("BoAAAPositionTrn", "ParcelID", listedAfterEdit(0).Split("|"c)(0))(0)("TranYTM")))
+    End Sub
     Private Shared Function Tree(ByVal nodes As TreeNodeCollection) As String
         Return String.Join(",", nodes.Cast(Of TreeNode).Select(Function(n) n.Text & If(n.Nodes.Count > 0, "(" & Tree(n.Nodes) & ")", "")))
     End Function
@@ -432,11 +503,15 @@ Public Class ScreensOfPiece5Tests
     ' CASH > Non-Omnibus Placement Editing: Load Placement lists the placements maturing on the chosen date
     ' with each fund's cash left and the interest due; a changed injection recomputes them; a selected
     ' placement its fund's cash can't cover is refused, one over its cash limit is held as a breach,
-    ' one within both is saved and listed again.
+    ' one within both is saved and listed again; a breach approved with a remark is saved with its approval.
+    ' Global Limit shows each issuer group's share of the deposits held with the selected placements.
     <Fact>
     Public Sub NonOmnibusPlacementEditingSavesTheChangedPlacement()
         SignIn()
         Dim UC As New UcRCFoCashPlacementEdit
+        Dim breachListed As List(Of String) = Nothing
+        Dim closeRefused As Boolean = False
+        Dim limits As DataTable = Nothing
         OpenTab(UC, "Non-Omnibus Placement Editing",
                 Sub()
                     Dim placementDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtMaturityDate")
@@ -455,6 +530,12 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal(120000D, CDec(view.GetRowCellValue(1, "Total")))
                     Assert.Equal(380000D, CDec(view.GetRowCellValue(1, "CashLeft")))
                     Assert.Equal(394.52D, CDec(view.GetRowCellValue(1, "InterestDue")))
+                    ' Global Limit: each issuer group's deposits held, with the selected placement's change
+                    ' (120,000 for 100,000), as a share of them all; over the company's 0% each is a breach
+                    view.SetRowCellValue(1, "Selection", True)
+                    WhenShown(Of CashGlobalLimit)(Sub(f) limits = CType(Find(Of GridControl)(f, "GridControl1").DataSource, DataTable))
+                    Press(UC, "btnGlobalLimit")
+                    view.SetRowCellValue(1, "Selection", False)
 
                     view.SetRowCellValue(0, "Selection", True)
                     Messages.Clear()
@@ -474,20 +555,56 @@ Public Class ScreensOfPiece5Tests
                     Press(UC, "btnSave")
                     Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgTotal & "1" & FendarenMultilingual.Class_EN_US.Str_MsgEditedSuccessful, Messages)
                     Assert.Equal(120000.0, CDbl(view.GetRowCellValue(Listed(view, "qCshTrnID").IndexOf("P5PLC01"), "Total")))
+
+                    ' over the limit again: the breach, double-clicked, is approved in the breach management
+                    ' window (closing it with no remark is refused), and the save then keeps the approval
+                    Dim row01 As Integer = Listed(view, "qCshTrnID").IndexOf("P5PLC01")
+                    view.SetRowCellValue(row01, "Injection", 60000)
+                    view.SetRowCellValue(row01, "Selection", True)
+                    Press(UC, "btnSave")
+                    WhenShown(Of FrmCashBreachManagement)(Sub(f)
+                                                              Dim breaches As GridView = ViewOf(f, "GridControl1")
+                                                              breachListed = Listed(breaches, "qEventTrxID")
+                                                              breaches.SetRowCellValue(0, "Approved", True)
+                                                              f.Close()
+                                                              closeRefused = f.Visible
+                                                              breaches.SetRowCellValue(0, "Notes", "Issuer limit waived")
+                                                              f.Close()
+                                                          End Sub)
+                    DoubleClickGrid(Find(Of GridControl)(UC, "GridControl1"))
+                    Messages.Clear()
+                    Press(UC, "btnSave")
                 End Sub)
+        Dim deposit = Function(group As String) CDbl(limits.Select("qIssuerGrpCode = '" & group & "'")(0)("TotalDeposit"))
+        ' GRPH8 holds 50,000 at rate 2 (its matured deposit left out); P5PLC01's issuer has no group ("0")
+        Assert.Equal(100000.0, deposit("GRPH8"))
+        Assert.Equal(20000.0, deposit("0"))
+        Dim allDeposits As Double = limits.Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r("TotalDeposit")))
+        Assert.All(limits.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(CDbl(r("TotalDeposit")) / allDeposits, CDbl(r("GlobalLimit")), 6))
+        Assert.All(limits.Rows.Cast(Of DataRow), Sub(r) Assert.True(CBool(r("Breach"))))
+        Assert.Equal({"P5PLC01"}, breachListed.ToArray())
+        Assert.True(closeRefused)
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgTotal & "1" & FendarenMultilingual.Class_EN_US.Str_MsgBreachRecordAdded, Messages)
+        Dim approval As DataRow = StoreRows("_FoAAABreachAprTrn", "Remarks", "Issuer limit waived").Single()
+        Assert.Equal("FUND04", CStr(approval("qFundCode")))
+        Assert.Equal(160000.0, CDbl(approval("FaceValue")))
         Dim saved As DataRow = StoreRows("FoCshPositionTrn", "qCshTrnID", "P5PLC01").Single()
-        Assert.Equal(120000.0, CDbl(saved("FaceValue")))
-        Assert.Equal(-120000.0, CDbl(saved("Proceed")))
+        Assert.Equal(160000.0, CDbl(saved("FaceValue")))
+        Assert.Equal(-160000.0, CDbl(saved("Proceed")))
         Assert.Equal("FP", CStr(saved("qTrnCode")))
     End Sub
 
     ' CASH > Propose Deal: Load Maturity asks for the value date and currency; it lists the cash placements
     ' maturing on the value date, each with the profit earned to that date, the sum to roll over and the
-    ' financial institution of its cash account; a date with none says so.
+    ' financial institution of its cash account; a date with none says so. Upload proposes the selected
+    ' ones, and Edit lists, updates and deletes the deals proposed.
     <Fact>
     Public Sub ProposeDealListsTheMaturingPlacementsWithTheirProfit()
         SignIn()
         Dim UC As New UcRCCashProposedDeal
+        Dim proposed As List(Of String) = Nothing, proposedAfter As List(Of String) = Nothing
+        Dim interestDue, interestAtNewRate, faceValue As Decimal
+        Dim days As Long, proposedID As String = Nothing
         OpenTab(UC, "Propose Deal",
                 Sub()
                     Dim valueDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtValueDate")
@@ -513,7 +630,55 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal("CPP5", CStr(view.GetRowCellValue(first, "FinancialInstitution")))
                     Assert.Equal("FDP", CStr(view.GetRowCellValue(first, "CashType")))
                     Assert.Equal(3.65D, CDec(view.GetRowCellValue(first, "Rate")))
+
+                    ' Upload proposes the selected maturities (one without a bank account is refused); Edit
+                    ' lists the deals proposed for the value date, each with its interest due; a new rate
+                    ' recomputes it and, updated, is saved; a deal deleted is no longer listed
+                    For Each master As String In {"P5MAT01", "P5MAT02"}
+                        view.SetRowCellValue(masters.IndexOf(master), "Tenure", 30)
+                        view.SetRowCellValue(masters.IndexOf(master), "FoCshProposeAccruedValuation", "0")
+                        view.SetRowCellValue(masters.IndexOf(master), "Selection", True)
+                    Next
+                    view.SetRowCellValue(first, "qBankAccNo", "")
+                    Press(UC, "btnUpload")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgKeyInBankAccDealer, Messages)
+                    view.SetRowCellValue(first, "qBankAccNo", "BANKAC01")
+                    Press(UC, "btnUpload")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_RecordSaved, Messages)
+                    WhenShown(Of FormRPProposeTrnListing)(Sub(f)
+                                                              Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtValueDate").DateTime = New Date(2027, 4, 16)
+                                                              Press(f, "btnList")
+                                                              Dim deals As GridView = ViewOf(f, "GcProposeTrnList")
+                                                              proposed = Listed(deals, "qMasterID")
+                                                              Dim a As Integer = proposed.IndexOf("P5MAT01")
+                                                              proposedID = CStr(deals.GetRowCellValue(a, "qCshTrnID"))
+                                                              interestDue = CDec(deals.GetRowCellValue(a, "InterestDue"))
+                                                              deals.SetRowCellValue(a, "NewRate", "% 4.25")
+                                                              interestAtNewRate = CDec(deals.GetRowCellValue(a, "InterestDue"))
+                                                              faceValue = CDec(deals.GetRowCellValue(a, "FaceValue"))
+                                                              days = DateDiff("d", deals.GetRowCellValue(a, "ValueDate"), deals.GetRowCellValue(a, "MaturityDate"))
+                                                              deals.SetRowCellValue(a, "Adjustment", 555)
+                                                              deals.SetRowCellValue(a, "Selection", True)
+                                                              Press(f, "btnUpdate")
+                                                              deals.SetRowCellValue(Listed(deals, "qMasterID").IndexOf("P5MAT02"), "Selection", True)
+                                                              Answers.Enqueue(DialogResult.Yes)
+                                                              Press(f, "btnDelete")
+                                                              proposedAfter = Listed(deals, "qMasterID")
+                                                          End Sub)
+                    Messages.Clear()
+                    Press(UC, "btnEdit")
                 End Sub)
+        Assert.Equal({"P5MAT01", "P5MAT02"}, proposed.OrderBy(Function(d) d).ToArray())
+        ' the placement's face value for its days at 3.65%, then at 4.25%, on a 365-day basis
+        Assert.Equal(Math.Round(faceValue * 0.0365D * days / 365, 2), interestDue)
+        Assert.Equal(Math.Round(faceValue * 0.0425D * days / 365, 2), interestAtNewRate)
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgTotal & "1) " & FendarenMultilingual.Class_EN_US.Str_RecordSaved, Messages)
+        Assert.Equal({"P5MAT01"}, proposedAfter.ToArray())
+        Dim saved As DataRow = StoreRows("FoCshProposeTrn", "qCshTrnID", proposedID).Single()
+        Assert.Equal(0.0425, CDbl(saved("Rate")), 6)
+        Assert.Equal(555.0, CDbl(saved("InterestRM")))
+        Assert.Equal("BANKAC01", CStr(saved("SourceBankAccNo")))
+        Assert.Empty(StoreRows("FoCshProposeTrn", "qMasterID", "P5MAT02"))
     End Sub
 
     ' CASH > Omnibus Placement Editing: Load Placement lists the placements maturing on the chosen date, each

@@ -127,6 +127,55 @@ Public Class ScreensOfPiece7MoreTests
         Assert.Equal(0, billings(agent & "T2"))
     End Sub
 
+    ''' <summary>Loads a look-up's list with its Plus button and picks the value.</summary>
+    Private Shared Sub PickWithPlus(ByVal root As Control, ByVal name As String, ByVal value As Object)
+        Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
+        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus))
+        combo.ClosePopup()
+        combo.EditValue = value
+    End Sub
+
+    ' SBL > Billing Transaction, New and drill-down: a billing saved without the position it bills
+    ' is not recorded; with it, it is listed for the agent, and double-clicked it drills into the
+    ' agent's daily lending fees of the billed month with the agent's fee (amount x rank) and the total.
+    <Fact>
+    Public Sub SblBillingEnteredByHandIsListedAndDrillsIntoTheMonthsFees()
+        SignIn()
+        Dim _uc As New ObreRo.UcRSBLBillingEvents
+        Dim storedWithoutMaster As Integer = -1, listed As List(Of String) = Nothing, drilled As New List(Of String)
+        OpenTab(_uc, "Billing Transaction Event", Sub()
+                                                      WhenShown(Of ObreRo.FormSBLBillingTrans)(Sub(f)
+                                                                                                   Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtTradeDate").DateTime = New Date(2026, 10, 30)
+                                                                                                   PickWithPlus(f, "cmbFundCode", "FUND04")
+                                                                                                   PickWithPlus(f, "cmbStockCode", "4707")
+                                                                                                   PickWithPlus(f, "cmbCP", "CLA02")
+                                                                                                   Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtBillingAmount").Text = "37.50"
+                                                                                                   Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtRemarks").Text = "October lending fee"
+                                                                                                   Press(f, "btnSave")
+                                                                                                   storedWithoutMaster = AppServer.Store.Table("v_BoAAAPositionTrnXtra").Select("qCPCode = 'CLA02'").Length
+                                                                                                   PickWithPlus(f, "cmbMasterID", "SBLM10-01")
+                                                                                                   Answers.Enqueue(DialogResult.Yes)
+                                                                                                   Answers.Enqueue(DialogResult.OK)
+                                                                                                   Press(f, "btnSave")
+                                                                                               End Sub)
+                                                      Press(_uc, "btnNew")
+                                                      Find(Of DevExpress.XtraEditors.LookUpEdit)(_uc, "cmbAgency").EditValue = "CLA02"
+                                                      Press(_uc, "BtnSearch")
+                                                      Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcBillingTran")
+                                                      listed = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qMasterID")) & "|" & CStr(r("qFundCode")) & "|" & CDec(r("SCNetProceed")).ToString("0.00") & "|" & CDate(r("MonthEndDate")).ToString("yyyy-MM-dd")).ToList()
+                                                      WhenShown(Of ObreRo.FormSBLBillingDrill)(Sub(f)
+                                                                                                   For Each r As DataRow In CType(Find(Of DevExpress.XtraGrid.GridControl)(f, "gcSBLBillingDrill").DataSource, DataTable).Rows
+                                                                                                       drilled.Add(CDate(r("InterestDate")).ToString("yyyy-MM-dd") & "|" & CStr(r("qFundCode")) & "|" & CDec(r("DailyInterest")).ToString("0.00"))
+                                                                                                   Next
+                                                                                               End Sub)
+                                                      DoubleClickGrid(grid)
+                                                  End Sub)
+        Assert.Equal(0, storedWithoutMaster)
+        Assert.Equal({"SBLM10-01|FUND04|37.50|2026-10-31"}, listed.ToArray())
+        Assert.Equal({"2026-10-29|FUND04|12.50", "2026-10-30|FUND04|12.50", "2026-10-31|0.75|37.50"}, drilled.ToArray())
+        Assert.Equal("October lending fee", CStr(AppServer.Store.Table("BoAAAPositionTrn").Select("qMasterID = 'SBLM10-01'").Single()("Remarks")))
+    End Sub
+
     ' SBL > Billing Settlement: lists the unsettled SBL billings; an adjustment
     ' beyond the company's tolerance is refused and set back; Save with nothing ticked settles
     ' nothing; the ticked billing is settled and leaves the list.

@@ -214,6 +214,72 @@ Public Class ScreensOfPiece7Tests
         Assert.Empty(StoreRows("aaEqtCPExchangeFeeRatePdf", "qCPCode = '" & cp & "'"))
     End Sub
 
+    ' PORTFOLIO > Equity Broker Exchange Fee > New / Edit: a fee without its broker is not saved; one
+    ' broker's fees are saved and listed; "apply to all brokers" saves the fees of the exchange for
+    ' every broker and bank; an edited row shows its fees, keeps its broker and saves the change.
+    <Fact>
+    Public Sub BrokerExchangeFeeIsSavedForOneOrAllBrokersAndEdited()
+        SignIn()
+        Dim exchange As String = "XA" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim allExchange As String = "XB" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim _uc As New ObreRo.UcEQTBrokerExchangeFee
+        Dim keptOpen As Boolean = False, listedNew As List(Of String) = Nothing, listedAll As List(Of String) = Nothing
+        Dim shownStampDuty As String = Nothing, brokerLocked As Boolean = False
+        Dim fill = Sub(f As ObreRo.FormEQTBrokerExchangeFee, exchg As String)
+                       f.CmbExchange.SetMyValue(exchg)
+                       f.CmbStampDuty.SetMyValue("SD01")
+                       f.CmbClearingFee.SetMyValue("CF01")
+                       f.CmbSoftComm.SetMyValue("SC01")
+                       f.CmbVATF.SetMyValue("VAT01")
+                       f.CmbSalesTax.SetMyValue("ST01")
+                       f.CmbTransactionLevy.SetMyValue("TL01")
+                       f.CmbTLAppliesTo.EditValue = "B"
+                   End Sub
+        OpenTab(_uc, "EQT Broker Exchange Fee", Sub()
+                                                    Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridData")
+                                                    WhenShown(Of ObreRo.FormEQTBrokerExchangeFee)(Sub(f)
+                                                                                                      fill(f, exchange)
+                                                                                                      Press(f, "BtnSave")
+                                                                                                      keptOpen = f.Visible
+                                                                                                      f.CmbBroker.SetMyValue("BRK03")
+                                                                                                      Answers.Enqueue(DialogResult.Yes)
+                                                                                                      Press(f, "BtnSave")
+                                                                                                  End Sub)
+                                                    _uc.ToolStripButton1.PerformClick()
+                                                    listedNew = ListedIn(grid, "qExchgCode")
+                                                    WhenShown(Of ObreRo.FormEQTBrokerExchangeFee)(Sub(f)
+                                                                                                      f.ChkAllBroker.Checked = True
+                                                                                                      fill(f, allExchange)
+                                                                                                      Answers.Enqueue(DialogResult.Yes)
+                                                                                                      Press(f, "BtnSave")
+                                                                                                  End Sub)
+                                                    _uc.ToolStripButton1.PerformClick()
+                                                    Dim exchanges As List(Of String) = ListedIn(grid, "qExchgCode")
+                                                    Dim brokers As List(Of String) = ListedIn(grid, "qCPCode")
+                                                    listedAll = Enumerable.Range(0, brokers.Count).Where(Function(i) exchanges(i) = allExchange).Select(Function(i) brokers(i)).OrderBy(Function(b) b).ToList()
+                                                    _uc.GridViewData.FocusedRowHandle = exchanges.IndexOf(exchange)
+                                                    WhenShown(Of ObreRo.FormEQTBrokerExchangeFee)(Sub(f)
+                                                                                                      shownStampDuty = f.CmbStampDuty.Text
+                                                                                                      brokerLocked = Not f.CmbBroker.Enabled
+                                                                                                      f.CmbStampDuty.SetMyValue("SD09")
+                                                                                                      Answers.Enqueue(DialogResult.Yes)
+                                                                                                      Press(f, "BtnSave")
+                                                                                                  End Sub)
+                                                    _uc.ToolStripButton3.PerformClick()
+                                                End Sub)
+        Assert.True(keptOpen)
+        Assert.Single(listedNew.Where(Function(x) x = exchange))
+        Dim brokersAndBanks As List(Of String) = AppServer.Store.Table("aaAAACounterPartySdf").Rows.Cast(Of DataRow).Where(Function(r) {"1", "3"}.Contains(Convert.ToString(r("qCPType")))).Select(Function(r) CStr(r("qCPCode"))).OrderBy(Function(b) b).ToList()
+        Assert.Contains("BNK01", brokersAndBanks)
+        Assert.DoesNotContain("CUST01", brokersAndBanks)
+        Assert.Equal(brokersAndBanks, listedAll)
+        Assert.Equal("SD01", shownStampDuty)
+        Assert.True(brokerLocked)
+        Dim saved As DataRow() = StoreRows("aaEqtCPExchangeFeeRatePdf", "qExchgCode = '" & exchange & "'")
+        Assert.Single(saved)
+        Assert.Equal({"BRK03", "SD09", "CF01", "TL01", "B"}, {CStr(saved(0)("qCPCode")), CStr(saved(0)("StampDuty")), CStr(saved(0)("ClearingFee")), CStr(saved(0)("TransactionLevy")), CStr(saved(0)("TransactionLevyAppliesTo"))})
+    End Sub
+
     ' PORTFOLIO > Budget Wizard: New without a budget code saves nothing; a full entry is saved and
     ' listed; Edit changes its value; Delete answered Yes removes it from the server and the list.
     <Fact>
@@ -354,7 +420,8 @@ Public Class ScreensOfPiece7Tests
 
     ' PORTFOLIO > Reasonable Check: the company settings choose the checks; those switched off hide
     ' their tabs, those on list the server's results when the window shows; Generate reads the
-    ' valuation check again for the cycle picked and says it is done.
+    ' valuation check again for the cycle picked and says it is done; a fund double-clicked lists its
+    ' holdings of that date and cycle valued incompletely, each with the check it failed.
     <Fact>
     Public Sub ReasonableCheckListsTheChecksSwitchedOnForTheCyclePicked()
         SignIn()
@@ -363,7 +430,7 @@ Public Class ScreensOfPiece7Tests
             StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = s.Value
         Next
         Dim navFunds As List(Of String) = Nothing, firstCycle As List(Of String) = Nothing, secondCycle As List(Of String) = Nothing
-        Dim hidden As Boolean() = Nothing
+        Dim hidden As Boolean() = Nothing, incomplete As DataTable = Nothing
         Try
             Dim frmC As New ObreRo.FormCheckTran(0)
             OpenDialog(frmC, Sub()
@@ -373,8 +440,21 @@ Public Class ScreensOfPiece7Tests
                                  Dim valuation = Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridValChk")
                                  firstCycle = ListedIn(valuation, "qFundCode")
                                  Find(Of DevExpress.XtraEditors.LookUpEdit)(frmC, "CmbCycle").EditValue = "1"
+                                 frmC.DateEditValDate.DateTime = New Date(2026, 3, 16)
                                  Press(frmC, "BtnGenerate")
                                  secondCycle = ListedIn(valuation, "qFundCode")
+                                 WhenShown(Of ObreRo.FormIncompleteValListting)(Sub(f)
+                                                                                     Application.DoEvents()
+                                                                                     incomplete = CType(f.gcValChk.DataSource, DataTable)
+                                                                                 End Sub)
+                                 frmC.gvValChk.FocusedRowHandle = 0
+                                 DoubleClickGrid(valuation)
+                                 Dim waited As Integer = 0
+                                 While incomplete Is Nothing AndAlso waited < 100
+                                     Application.DoEvents()
+                                     Threading.Thread.Sleep(50)
+                                     waited += 1
+                                 End While
                              End Sub)
         Finally
             For Each s In settings
@@ -385,6 +465,9 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal({"FUND01", "FUND02"}, navFunds)
         Assert.Equal({"FUND01"}, firstCycle)
         Assert.Equal({"FUND02"}, secondCycle)
+        Assert.Equal({"PMH90000001", "PMH90000002"}, incomplete.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qMasterID"))).OrderBy(Function(m) m).ToArray())
+        Assert.Equal("Last Available Valuation", CStr(incomplete.Select("qMasterID = 'PMH90000001'")(0)("CheckType")))
+        Assert.Equal("Incomplete Valuation", CStr(incomplete.Select("qMasterID = 'PMH90000002'")(0)("CheckType")))
         Assert.Equal({FendarenMultilingual.Class_EN_US.Str_Done}, Messages)
     End Sub
 

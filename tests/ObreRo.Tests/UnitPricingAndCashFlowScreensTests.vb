@@ -157,6 +157,48 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal({"Coupon received FD001", "Custodian fee"}, drilled.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Details"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
+    ' CASH > Cash Flow Details (company "NM"), Add New: the add fund dialog refuses a blank fund; each
+    ' fund added is listed, one already listed is refused; saved, they are listed again with their names.
+    <Fact>
+    Public Sub NorrotorCashFlowDetailsAddsFundsAndSavesThem()
+        SignIn()
+        Dim UC As New ObreRo.UCRCFundBankDetailsNorrotor
+        Dim stayedOpen As Boolean = False
+        Dim added As List(Of String) = Nothing
+        Dim reloaded As DataTable = Nothing
+        Dim addFund = Sub(fund As String, blankFirst As Boolean)
+                          WhenShown(Of ObreRo.FormRCAddFundBankDetails)(Sub(f)
+                                                                            If blankFirst Then
+                                                                                Press(f, "btnAdd")
+                                                                                stayedOpen = f.Visible
+                                                                            End If
+                                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue(fund)
+                                                                            Press(f, "btnAdd")
+                                                                        End Sub)
+                          Press(UC, "btnAddNew")
+                      End Sub
+        OpenTab(UC, "Cash Flow Details", Sub()
+                                             UC.CmbCurrency.SetMyValue("USD")
+                                             Press(UC, "btnLoadAll")
+                                             addFund("FUND01", True)
+                                             addFund("FUND04", False)
+                                             addFund("FUND02", False)
+                                             added = ListedIn(UC.GCBank, "qFundCode")
+                                             Answers.Enqueue(DialogResult.Yes)
+                                             Press(UC, "btnSave")
+                                             Press(UC, "btnLoadAll")
+                                             reloaded = CType(UC.GCBank.DataSource, DataTable)
+                                         End Sub)
+        Assert.True(stayedOpen)
+        ' FUND02 is the one fund the USD download lists
+        Assert.Equal({"FUND01", "FUND02", "FUND04"}, added.OrderBy(Function(x) x).ToArray())
+        Assert.Contains(MainMdl.MYLanguage.Str_FundCodeExisting, Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_RecordSaved, Messages)
+        Assert.Equal(3, AppServer.Store.Table("_FoCshBankDetail").Select("qCurrencyCode = 'USD'").Length)
+        Assert.Equal({"FUND01", "FUND02", "FUND04"}, reloaded.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).OrderBy(Function(x) x).ToArray())
+        Assert.Equal("Growth Equity Fund", CStr(reloaded.Select("qFundCode = 'FUND01'")(0)("FundName")))
+    End Sub
+
     ' CASH > Omnibus Placement: Load lists the payment entity groups and their funds with the funds'
     ' cash available summed per group; New Group adds a group row.
     <Fact>
@@ -179,6 +221,62 @@ Public Class UnitPricingAndCashFlowScreensTests
         ' PE01 holds FUND01 (cash 1) and FUND02 (cash 2)
         Assert.Equal(3D, CDec(groups.Select("PaymentEntity = 'PE01'")(0)("TotalCashAvailable")))
         Assert.Equal(groups.Rows.Count + 1, groupsAfterNew)
+    End Sub
+
+    ' CASH > Omnibus Placement, Group Exception: a sheet whose placements take a fund past its cash
+    ' available is refused; one within it is listed as placements (rate as a fraction, proceeds
+    ' negative) and uploaded.
+    <Fact>
+    Public Sub OmnibusGroupExceptionUploadsTheSheetsPlacements()
+        SignIn()
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Dim writeSheet = Sub(path As String, amounts As Double(), remarks As String())
+                             Using book As New ClosedXML.Excel.XLWorkbook()
+                                 Dim sheet = book.AddWorksheet("CSH")
+                                 sheet.Cell("A1").Value = "Group"
+                                 For i As Integer = 0 To amounts.Length - 1
+                                     Dim n As Integer = i + 2
+                                     sheet.Cell("A" & n).Value = "GX" : sheet.Cell("B" & n).Value = "FUND04" : sheet.Cell("C" & n).Value = 3.5 - i
+                                     sheet.Cell("D" & n).Value = 30 : sheet.Cell("E" & n).Value = bizDate : sheet.Cell("F" & n).Value = bizDate.AddDays(30)
+                                     sheet.Cell("G" & n).Value = "CPP5" : sheet.Cell("H" & n).Value = "FDP" : sheet.Cell("I" & n).Value = amounts(i)
+                                     sheet.Cell("K" & n).Value = "BANKAC01" : sheet.Cell("L" & n).Value = "MYR" : sheet.Cell("Q" & n).Value = remarks(i)
+                                 Next
+                                 book.SaveAs(path)
+                             End Using
+                         End Sub
+        Dim over As String = "/tmp/ObreRoGrpExc-over-" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".xlsx"
+        Dim within As String = "/tmp/ObreRoGrpExc-" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".xlsx"
+        ' FUND04 has 500,000 cash available
+        writeSheet(over, {300000, 250000}, {"GX over 1", "GX over 2"})
+        writeSheet(within, {300000, 150000}, {"GX exception 1", "GX exception 2"})
+        Dim UC As New ObreRo.UCRCOmnibusPlacement
+        Dim uploadAfterRefusal As Boolean = True
+        Dim listed As List(Of String) = Nothing
+        OpenTab(UC, "Omnibus Placement", Sub()
+                                             WhenShown(Of ObreRo.FormRCOmnibusGroupException)(Sub(f)
+                                                                                                  ChooseFile(over)
+                                                                                                  Press(f, "btnExcelUpload")
+                                                                                                  uploadAfterRefusal = Find(Of Button)(f, "btnUpload").Enabled
+                                                                                                  ChooseFile(within)
+                                                                                                  Press(f, "btnExcelUpload")
+                                                                                                  listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(f, "gcExcelUpload"), "Remarks")
+                                                                                                  Answers.Enqueue(DialogResult.Yes)
+                                                                                                  Press(f, "btnUpload")
+                                                                                              End Sub)
+                                             Press(UC, "btnExcelUpload")
+                                         End Sub)
+        Assert.False(uploadAfterRefusal)
+        Assert.Contains("Cash Available less than 0 at fund = FUND04", Messages)
+        Assert.Equal({"GX exception 1", "GX exception 2"}, listed.ToArray())
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "2" & MainMdl.MYLanguage.Str_MsgUploadedSuccessful, Messages)
+        Assert.Empty(AppServer.Store.Table("FoCshPositionTrn").Select("Remarks LIKE 'GX over*'"))
+        Dim saved As DataRow = StoreRow("FoCshPositionTrn", "Remarks = 'GX exception 1'")
+        Assert.Equal(0.035, CDbl(saved("Rate")), 6)
+        Assert.Equal(-300000D, CDec(saved("Proceed")))
+        Assert.Equal("FP", CStr(saved("qTrnCode")))
+        Assert.Equal("FDP*MYR*CPP5", CStr(saved("qStockCode")))
+        Assert.Equal(bizDate.AddDays(30), CDate(saved("MaturityDate")).Date)
+        Assert.Equal(0.025, CDbl(StoreRow("FoCshPositionTrn", "Remarks = 'GX exception 2'")("Rate")), 6)
     End Sub
 
     ' REPORT > Third Party Upload File: the chosen procedure's parameters are asked for; without a

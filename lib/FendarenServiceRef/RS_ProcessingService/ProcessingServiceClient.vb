@@ -64,8 +64,8 @@ Namespace RS_ProcessingService
             Channel.CreateBAEvent(FundCode, StockCode, TradeDate, MaturityDate, CP, TrnCcy, IntRate, TradeVolume, CustodianCode, SourceBankAcc, Remarks, KeyInBy, KeyInDate, TrnID, OverWriteAccDate, PlacementAccDate, OverWriteMatAccDate, MatureDate, AutoSettleMaturity, IntRcv, BACode, PaidAmount)
         End Sub
 
-        Public Sub CreateMargin(ByVal TrnType As String, ByVal FundCode As String, ByVal p2 As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal CPCode As String, ByVal SettCurrency As String, ByVal p7 As Integer, ByVal TopUp As String, ByVal FacilityId As String, ByVal BankAccNo As String, ByVal Remark As String, ByVal KeyInBy As String, ByVal KeyInDate As Date, ByVal TradeDate2 As Date, ByVal TradeDate3 As Date, ByVal p16 As Boolean, ByVal p17 As Integer) Implements IProcessingService.CreateMargin
-            Channel.CreateMargin(TrnType, FundCode, p2, TradeDate, MaturityDate, CPCode, SettCurrency, p7, TopUp, FacilityId, BankAccNo, Remark, KeyInBy, KeyInDate, TradeDate2, TradeDate3, p16, p17)
+        Public Sub CreateMargin(ByVal TrnType As String, ByVal FundCode As String, ByVal p2 As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal CPCode As String, ByVal SettCurrency As String, ByVal p7 As Integer, ByVal TopUp As String, ByVal FacilityId As String, ByVal BankAccNo As String, ByVal Remark As String, ByVal KeyInBy As String, ByVal KeyInDate As Date, ByVal BackDate As Boolean, ByVal BackDate2 As Boolean, ByVal p16 As Boolean, ByVal p17 As Integer) Implements IProcessingService.CreateMargin
+            Channel.CreateMargin(TrnType, FundCode, p2, TradeDate, MaturityDate, CPCode, SettCurrency, p7, TopUp, FacilityId, BankAccNo, Remark, KeyInBy, KeyInDate, BackDate, BackDate2, p16, p17)
         End Sub
 
         Public Sub CSHReDiminution(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String, ByVal StockCode As String) Implements IProcessingService.CSHReDiminution

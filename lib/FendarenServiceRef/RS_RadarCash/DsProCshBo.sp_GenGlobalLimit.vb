@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of sp_GenGlobalLimitRow)
 
             Public Sub New()
-                MyBase.New("sp_GenGlobalLimit", "qIssuerGrpCode", GetType(String))
+                MyBase.New("sp_GenGlobalLimit", "qIssuerGrpCode", GetType(String), "TotalHoldingMVFC", GetType(Decimal))
             End Sub
 
             Public Function Newsp_GenGlobalLimitRow() As sp_GenGlobalLimitRow

@@ -46,7 +46,7 @@ Namespace RS_UnitPricing
         <OperationContract()>
         Function GetMultiClassUnitPricingTrn(ByVal Currency As String, ByVal CloseFlagList As String, ByVal IsCompany As Boolean, ByVal ValDate As Date, ByVal Cycle As Integer, ByVal Foreign As String, ByVal LastPrice As Integer, ByVal FromMethod As Integer, ByVal ToMethod As Integer) As DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable
         <OperationContract()>
-        Function GetMultipleOpenStateUnitPricingList(ByVal IsLastPrice As Boolean) As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable
+        Function GetMultipleOpenStateUnitPricingList(ByRef IsLastPrice As Boolean) As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable
         <OperationContract()>
         Function GetRebateList(ByVal qFundCode As String, ByVal ValDate As Date) As DataTable
         <OperationContract()>

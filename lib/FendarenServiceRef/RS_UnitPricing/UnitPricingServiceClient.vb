@@ -92,7 +92,7 @@ Namespace RS_UnitPricing
             Return Channel.GetMultiClassUnitPricingTrn(Currency, CloseFlagList, IsCompany, ValDate, Cycle, Foreign, LastPrice, FromMethod, ToMethod)
         End Function
 
-        Public Function GetMultipleOpenStateUnitPricingList(ByVal IsLastPrice As Boolean) As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable Implements IUnitPricingService.GetMultipleOpenStateUnitPricingList
+        Public Function GetMultipleOpenStateUnitPricingList(ByRef IsLastPrice As Boolean) As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable Implements IUnitPricingService.GetMultipleOpenStateUnitPricingList
             Return Channel.GetMultipleOpenStateUnitPricingList(IsLastPrice)
         End Function
 

@@ -181,11 +181,20 @@ Namespace Services
         End Function
 
         Public Function ReverseMargin(ByVal qEventTrxID As String) As Boolean Implements ICashService.ReverseMargin
-            Return True
+            ' The margin journal of that GL key is reversed (taken out of the store); False when there is none.
+            Return Store.Delete("BoAAAManualJournalTrn", "GLKey", If(qEventTrxID, "")) > 0
         End Function
 
         Public Function ReverseRepoUpdateThreshold(ByVal DTCollateral As DataTable) As Boolean Implements ICashService.ReverseRepoUpdateThreshold
-            Save(DTCollateral)
+            ' Each deal sent (by its event) takes the threshold sent (in %), kept as a fraction where the deal and its facility
+            ' keep it (fTranRefPrice, Threshold); False when a deal is not found.
+            For Each sent As DataRow In DTCollateral.Rows
+                Dim sEventTrxID As String = Text(sent("qEventTrxID"))
+                If Store.Find("qEventTrxID", "BoAAAPositionTrn", "qEventTrxID", sEventTrxID) Is Nothing Then Return False
+                Dim dThreshold As Decimal = CDec(Val(Text(sent("Threshold")))) / 100
+                Upsert("BoAAAPositionTrn", 1, "qEventTrxID", sEventTrxID, "fTranRefPrice", dThreshold)
+                If Store.Find("qFacilityID", "BoCshFacilityTrn", "qEventTrxID", sEventTrxID) IsNot Nothing Then Upsert("BoCshFacilityTrn", 1, "qEventTrxID", sEventTrxID, "Threshold", dThreshold)
+            Next
             Return True
         End Function
 

@@ -22,7 +22,10 @@ Namespace Services
         End Sub
 
         Public Sub DeleteFoCshProposeDeal(ByVal FoCshProposeTrn As DsProCshFo.FoCshProposeTrnDataTable) Implements IRadarCashService.DeleteFoCshProposeDeal
-            Save(FoCshProposeTrn)
+            ' The proposed deals sent (as read) are deleted by their transaction ID.
+            For Each deal As DataRow In FoCshProposeTrn.Rows
+                If deal.RowState <> DataRowState.Deleted Then Delete("FoCshProposeTrn", "qCshTrnID", deal("qCshTrnID"))
+            Next
         End Sub
 
         Public Function EditPlacementOmnibus(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean Implements IRadarCashService.EditPlacementOmnibus
@@ -115,7 +118,7 @@ Namespace Services
         End Function
 
         Public Function GetDataByFundAndValuedDate(ByVal fundcode As String, ByVal g_CurrentCompanyID As String, ByVal valDate As Date) As DsProCshFo.FoCshProposeTrnDataTable Implements IRadarCashService.GetDataByFundAndValuedDate
-            Return Filtered(New DsProCshFo.FoCshProposeTrnDataTable, "qFundCode", fundcode, "qCompanyID", g_CurrentCompanyID)
+            Return Filtered(New DsProCshFo.FoCshProposeTrnDataTable, "qFundCode", fundcode, "qCompanyID", g_CurrentCompanyID, "ValueDate", valDate.Date)
         End Function
 
         Public Function getDataForRptCshHolding(ByVal HistoryDate1 As Date, ByVal MaturityDate1 As Date, ByVal FundCode As String, ByVal arg3 As String) As DsProCshFo.sp_RptCshHoldingDataTable Implements IRadarCashService.getDataForRptCshHolding
@@ -143,7 +146,32 @@ Namespace Services
         End Function
 
         Public Function GetGlobalLimit(ByVal GetBoBizDate As Date) As DsProCshBo.sp_GenGlobalLimitDataTable Implements IRadarCashService.GetGlobalLimit
-            Return Filtered(New DsProCshBo.sp_GenGlobalLimitDataTable)
+            ' Each issuer group's cash placements held on the date (traded on or before it, maturing
+            ' after it): their face value times the placement's exchange rate, summed. The group is the
+            ' placement's own, else that of its institution's issuer; a placement with none is left out.
+            Dim result As New DsProCshBo.sp_GenGlobalLimitDataTable
+            Dim held As New Dictionary(Of String, Decimal)(StringComparer.OrdinalIgnoreCase)
+            Dim valueOf = Function(row As DataRow, column As String, type As Type) If(row.Table.Columns.Contains(column), ToType(row(column), type), DBNull.Value)
+            For Each placement As DataRow In Table("FoCshPositionTrn").Select()
+                Dim traded As Object = valueOf(placement, "TradeDate", GetType(Date))
+                Dim matures As Object = valueOf(placement, "MaturityDate", GetType(Date))
+                Dim faceValue As Object = valueOf(placement, "FaceValue", GetType(Decimal))
+                If IsDBNull(traded) OrElse IsDBNull(matures) OrElse IsDBNull(faceValue) Then Continue For
+                If CDate(traded).Date > GetBoBizDate.Date OrElse CDate(matures).Date <= GetBoBizDate.Date Then Continue For
+                Dim group As String = Text(valueOf(placement, "qIssuerGrpCode", GetType(String)))
+                If String.IsNullOrEmpty(group) Then
+                    Dim issuer As String = Find("qIssuerCode", "aaCshCounterPartyPdf", "qCPCode", If(Text(valueOf(placement, "qCPCode", GetType(String))), ""))
+                    If Not String.IsNullOrEmpty(issuer) Then group = Find("qIssuerGrpCode", "aaAAAIssuerSdf", "qIssuerCode", issuer)
+                End If
+                If String.IsNullOrEmpty(group) Then Continue For
+                Dim rate As Object = valueOf(placement, "ExchgRateSF", GetType(Decimal))
+                Dim amount As Decimal = CDec(faceValue) * If(IsDBNull(rate) OrElse CDec(rate) = 0D, 1D, CDec(rate))
+                held(group) = If(held.ContainsKey(group), held(group), 0D) + amount
+            Next
+            For Each group As KeyValuePair(Of String, Decimal) In held
+                result.Rows.Add(group.Key, group.Value)
+            Next
+            Return result
         End Function
 
         Public Function GetMaxPrintPage() As Integer Implements IRadarCashService.GetMaxPrintPage

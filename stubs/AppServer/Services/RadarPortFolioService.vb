@@ -173,7 +173,8 @@ Namespace Services
         End Function
 
         Public Function GetCollateralByFacilityID(ByVal qFacilityID As String) As DsProCshBo.BoCshCollateralMstTrnDataTable Implements IRadarPortFolioService.GetCollateralByFacilityID
-            Return ListRows(New DsProCshBo.BoCshCollateralMstTrnDataTable, "qFacilityID", KeyOrAll(qFacilityID))
+            ' The bonds frozen for that facility (none without one).
+            Return ListRows(New DsProCshBo.BoCshCollateralMstTrnDataTable, "qFacilityID", If(qFacilityID, ""))
         End Function
 
         Public Function GetCollateralHoldingByqFundCode(ByVal FundCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetCollateralHoldingByqFundCode
@@ -591,7 +592,25 @@ Namespace Services
         End Sub
 
         Public Sub UpdateFreezeControl(ByVal Freeze As DataTable, ByVal qFacilityID As String, ByVal deAccDate As Date, ByVal arg3 As String, ByVal arg4 As Boolean) Implements IRadarPortFolioService.UpdateFreezeControl
-            Save(Freeze)
+            ' The facility's collateral becomes what the form sends: a ticked bond has its units (FreezeUnit) frozen for the
+            ' facility (one frozen already takes the new count, valued at its price per unit; a new one at its market price,
+            ' from the accounting date), an unticked bond of the facility is released.
+            If String.IsNullOrEmpty(qFacilityID) Then Return
+            For Each sent As DataRow In Freeze.Rows
+                Dim sMasterID As String = Text(sent("qMasterID"))
+                Dim dUnits As Decimal = CDec(Val(Text(sent("FreezeUnit"))))
+                Dim frozen As DataRow = Table("BoCshCollateralMstTrn").Select().FirstOrDefault(Function(c) Matches(c, {"qFacilityID", qFacilityID, "qMasterID", sMasterID}))
+                If IsDBNull(sent("Select")) OrElse Not CBool(sent("Select")) Then
+                    If Text(sent("qFacilityID")) <> "" Then Store.Delete("BoCshCollateralMstTrn", "qFacilityID", qFacilityID, "qMasterID", sMasterID)
+                ElseIf frozen IsNot Nothing Then
+                    Dim dOldUnits As Decimal = CDec(Val(Text(frozen("FaceValue"))))
+                    Dim dValue As Decimal = If(dOldUnits = 0, 0D, CDec(Val(Text(frozen("LastMarketValue")))) / dOldUnits * dUnits)
+                    Upsert("BoCshCollateralMstTrn", 2, "qFacilityID", qFacilityID, "qMasterID", sMasterID, "FaceValue", dUnits, "LastMarketValue", dValue)
+                Else
+                    Store.Insert("BoCshCollateralMstTrn", "qFacilityID", qFacilityID, "qFundCode", Desc("qFundCode", "BoCshFacilityTrn", "qFacilityID", qFacilityID), "qMasterID", sMasterID,
+                                 "qStockCode", sent("qStockCode"), "FaceValue", dUnits, "LastMarketValue", dUnits * CDec(Val(Desc("MarketPrice", "sp_GetReverseRepoBondView", "qMasterID", sMasterID))), "TradeDate", deAccDate)
+                End If
+            Next
         End Sub
 
         Public Sub UpdateGSTClient(ByVal DT As DsProGenGST.aaAAAGSTClientSdfDataTable) Implements IRadarPortFolioService.UpdateGSTClient

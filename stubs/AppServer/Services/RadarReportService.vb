@@ -112,11 +112,23 @@ Namespace Services
             End Select
         End Sub
 
+        ''' <summary>The users a report's rights are given to: each user's ID and name.</summary>
         Public Function GetUserList() As DataTable Implements IRadarReportService.GetUserList
-            Return New DataTable("GetUserList")
+            Dim result As New DataTable("GetUserList")
+            result.Columns.Add("ID", GetType(String))
+            result.Columns.Add("UserName", GetType(String))
+            For Each row As DataRow In Table("_User").Select("", "U_ID")
+                result.Rows.Add(Text(row("U_ID")), Trim(Text(row("FirstName")) & " " & Text(row("LastName"))))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
+        ''' <summary>The users (IDs joined by |) who may edit and who may view the saved user report.</summary>
         Public Sub UserReportSecurityAssign(ByVal cmbRptName As String, ByVal sEditors As String, ByVal sViewers As String) Implements IRadarReportService.UserReportSecurityAssign
+            If Table("aaAAARptWizardTemplateSave").Select().Any(Function(r) Same(r("vaRptName"), cmbRptName)) Then
+                Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", cmbRptName, "EditorList", sEditors, "ViewerList", sViewers)
+            End If
         End Sub
 
         ''' <summary>
@@ -305,10 +317,20 @@ Namespace Services
             Return New DataTable("GetReportType")
         End Function
 
+        ''' <summary>
+        ''' Saves the user report under its name (p1): report type, title, source table, the query
+        ''' built on it and the fields shown (sValue, a|b|c); a new report has no editors or viewers yet.
+        ''' </summary>
         Public Sub CreateRptTemplate(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String) Implements IRadarReportService.CreateRptTemplate
+            Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", p1, "qRptType", p2, "vaRptTitle", p3, "nvTableName", p4, "nvProcedure", p5, "nvDisplay", sValue)
+            Dim saved As DataRow = Table("aaAAARptWizardTemplateSave").Select().First(Function(r) Same(r("vaRptName"), p1))
+            For Each column As String In {"EditorList", "ViewerList"}
+                If Not saved.Table.Columns.Contains(column) OrElse IsDBNull(saved(column)) Then Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", p1, column, "")
+            Next
         End Sub
 
         Public Sub DeleteRptTemplate(ByVal p1 As String) Implements IRadarReportService.DeleteRptTemplate
+            Delete("aaAAARptWizardTemplateSave", "vaRptName", p1)
         End Sub
 
         Public Sub SaveProcSetting(ByVal cmbProcName As String, ByVal CmbProcType As String, ByVal MemoQuery As String, ByVal str_Param As String, ByVal str_AutoValue As String, ByVal str_Path As String, ByVal str_Template As String, ByVal str_FileType As String, ByVal str_DefValue As String, ByVal str_CaptionValue As String) Implements IRadarReportService.SaveProcSetting

@@ -229,8 +229,9 @@ Namespace Services
             Return Filtered(New DsProAgyBo._AgentCommChartSdfDataTable, "qAgentComCategory", AgentComCat, "EffectiveDate", EffectiveDate, "Rank", Rank, "qCommAssetClass", CommAssetClass)
         End Function
 
+        ''' <summary>The counterparties of either type given (brokers and banks: 1 and 3).</summary>
         Public Function GetCounterPartyBy2Type(ByVal arg0 As Short, ByVal arg1 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyBy2Type
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+            Return RowsWhere(New dsSDFCP.aaAAACounterPartySdfDataTable, Function(r) Same(r("qCPType"), CInt(arg0)) OrElse Same(r("qCPType"), CInt(arg1)))
         End Function
 
         Public Function GetCounterPartyByCPCode(ByVal CPCode As String) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCPCode
@@ -249,8 +250,9 @@ Namespace Services
             Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "CommunicationMethod", "CTM")
         End Function
 
+        ''' <summary>The counterparties whose holdings are matched by file (communication method PHM).</summary>
         Public Function GetCounterPartyByPHM() As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByPHM
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable)
+            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "CommunicationMethod", "PHM")
         End Function
 
         Public Function GetCounterPartyByType(ByVal Broker As Integer) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByType

@@ -54,8 +54,9 @@ Namespace Services
             Return Filtered(New DsProRskMo._Limit_DelegationHstDataTable, "FromUser", DELUser, "ComplianceAssetClass", CAClass, "qCompanyID", Company, "StartDate", StartDate.Date).Count > 0
         End Function
 
+        ''' <summary>The user's delegations of that type not reversed and not ended before the date.</summary>
         Public Function Get_Limit_DelegationHstByDELUser(ByVal DELUser As String, ByVal BizDate As Date, ByVal DELType As String) As DsProRskMo._Limit_DelegationHstDataTable Implements ISDFComplianceService.Get_Limit_DelegationHstByDELUser
-            Return Filtered(New DsProRskMo._Limit_DelegationHstDataTable, "FromUser", DELUser, "TypeOfLimit", DELType)
+            Return RowsWhere(New DsProRskMo._Limit_DelegationHstDataTable, Function(r) Matches(r, {"FromUser", DELUser, "TypeOfLimit", DELType}) AndAlso Not (r.Table.Columns.Contains("ReversalFlag") AndAlso Same(r("ReversalFlag"), True)) AndAlso (Not r.Table.Columns.Contains("EndDate") OrElse IsDBNull(r("EndDate")) OrElse CDate(ToType(r("EndDate"), GetType(Date))).Date >= BizDate.Date))
         End Function
 
         Public Function Get_Limit_EmailAlertListSdfByEmail(ByVal Email As String, ByVal AlertType As String) As dsSDFCompliance._Limit_EmailAlertListSdfDataTable Implements ISDFComplianceService.Get_Limit_EmailAlertListSdfByEmail

@@ -80,7 +80,8 @@ Namespace Services
         End Function
 
         Public Function GetIncompleteValList(ByVal FundCode As String, ByVal ValDate As Date, ByVal Cycle As Integer) As DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable Implements ISDFSODEODService.GetIncompleteValList
-            Return Filtered(New DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable, "qFundCode", FundCode, "qCycle", Cycle)
+            ' The fund's holdings of that valuation date and closing cycle whose valuation is not of the date.
+            Return Filtered(New DsProGenUp.pvBoAAAPositionMstHstSelectIncompleteValListDataTable, "qFundCode", FundCode, "HistoryDate", ValDate.Date, "CloseCycle", Cycle)
         End Function
 
         Public Sub GetMaxCycleSeq(ByRef Cycle1Count As Integer, ByRef Cycle2Count As Integer) Implements ISDFSODEODService.GetMaxCycleSeq

@@ -7,6 +7,15 @@ Namespace Services
         Implements ITransactionService
 
         Public Sub AddSBLBillingTrn(ByVal StockCode As String, ByVal CP As String, ByVal ToShortDateString As String, ByVal ToShortDateString2 As String, ByVal BillingAmount As Double, ByVal MasterID As String, ByVal Remarks As String) Implements ITransactionService.AddSBLBillingTrn
+            ' A billing entered by hand: a billing event of the lending agent on the SBL position (master) billed, on the
+            ' accounting date (the first date, as the screen writes it) for that month, settled on the second; not yet billed.
+            Dim accDate As Date = CDate(ToShortDateString)
+            Dim monthEnd As Date = New Date(accDate.Year, accDate.Month, 1).AddMonths(1).AddDays(-1)
+            Dim fundCode As String = Desc("qFundCode", "BoAAAPositionMstHst", "qMasterID", MasterID)
+            Dim eventID As String = NextNo("SBB")
+            Insert("BoAAAPositionTrn", "qEventTrxID", eventID, "qMasterID", MasterID, "qProductType", "SBL", "qFundCode", fundCode, "qStockCode", StockCode, "qCPCode", CP, "AccDate", accDate, "PayDate", CDate(ToShortDateString2), "SCNetProceed", BillingAmount, "Remarks", Remarks)
+            Insert("v_BoAAAPositionTrnXtra", "qEventTrxID", eventID, "qMasterID", MasterID, "qFundCode", fundCode, "qStockCode", StockCode, "qCPCode", CP, "AccDate", accDate, "MonthEndDate", monthEnd,
+                   "SCNetProceed", BillingAmount, "BillingAmt", BillingAmount, "TranExpenses", 0, "CshRollOverFlag", 0, "Remarks", Remarks)
         End Sub
 
         Public Sub BatchTranProcess(ByVal DTBnd As DataTable, ByRef nCount As Integer) Implements ITransactionService.BatchTranProcess
@@ -51,10 +60,11 @@ Namespace Services
         End Sub
 
         Public Function GetBoAAAPositionTrn_SBL_Outstanding(ByVal GetBoBizDate As Date, ByVal SecCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetBoAAAPositionTrn_SBL_Outstanding
-            ' The lending and borrowing parcels: the transactions that carry a parcel ID.
+            ' The lending and borrowing parcels: the transactions that carry a parcel ID, less those reversed.
             Dim result As DsProGenBo.BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qStockCode", KeyOrAll(SecCode), "qFundCode", KeyOrAll(FundCode))
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
-                If Not result.Columns.Contains("ParcelID") OrElse String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) Then row.Delete()
+                If Not result.Columns.Contains("ParcelID") OrElse String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) Then row.Delete() : Continue For
+                If result.Columns.Contains("ReversalFlag") AndAlso {"1", "true"}.Contains(If(Text(row("ReversalFlag")), "").Trim().ToLower()) Then row.Delete()
             Next
             result.AcceptChanges()
             Return result
@@ -142,7 +152,13 @@ Namespace Services
         End Function
 
         Public Function GetSBLBillingDrillDown(ByVal MonthEndDate As Date, ByVal CPCode As String, ByVal StockCode As String, ByVal Mode As Integer) As dsProLenBo.pSBLBillingDrillDownDataTable Implements ITransactionService.GetSBLBillingDrillDown
-            Return ListRows(New dsProLenBo.pSBLBillingDrillDownDataTable, "qCPCode", KeyOrAll(CPCode), "qStockCode", KeyOrAll(StockCode))
+            ' The agent's daily lending fees of the stock over the billed month (up to its month end).
+            Dim result As dsProLenBo.pSBLBillingDrillDownDataTable = ListRows(New dsProLenBo.pSBLBillingDrillDownDataTable, "qCPCode", KeyOrAll(CPCode), "qStockCode", KeyOrAll(StockCode))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not InRange(row, "InterestDate", New Date(MonthEndDate.Year, MonthEndDate.Month, 1), MonthEndDate) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetSBLBillingTran(ByVal CPCode As String, ByVal AccDate As Date) As dsProLenBo.SBLBillingAmountTrnDataTable Implements ITransactionService.GetSBLBillingTran
@@ -190,7 +206,38 @@ Namespace Services
         End Function
 
         Public Function GetTransactionView(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal arg6 As String, ByVal arg7 As String, ByVal arg8 As String, ByVal arg9 As Integer, ByVal Query As String) As DataTable Implements ITransactionService.GetTransactionView
-            Return Listing("GetTransactionView")
+            ' The transaction view: the position transactions meeting the query (dates typed as dates),
+            ' with their stock's name and currency, the fund's currency and the settlement ID.
+            Dim source As DataTable = PlainRows("BoAAAPositionTrn")
+            Dim view As New DataTable("GetTransactionView")
+            For Each column As DataColumn In source.Columns
+                view.Columns.Add(column.ColumnName, If(column.ColumnName.EndsWith("Date"), GetType(Date), column.DataType))
+            Next
+            For Each column As String In {"StockName", "StockCurrency", "FundCurrency", "SettleID"}
+                If Not view.Columns.Contains(column) Then view.Columns.Add(column, GetType(String))
+            Next
+            For Each row As DataRow In source.Rows
+                Dim target As DataRow = view.NewRow()
+                For Each column As DataColumn In source.Columns
+                    Try
+                        target(column.ColumnName) = ToType(row(column), view.Columns(column.ColumnName).DataType)
+                    Catch ex As FormatException
+                    End Try
+                Next
+                target("StockName") = Find("StockName", "aaAAASecuritySdf", "qStockCode", row("qStockCode"))
+                target("StockCurrency") = Find("StockCurrency", "aaAAASecuritySdf", "qStockCode", row("qStockCode"))
+                target("FundCurrency") = Find("FundCurrency", "aaAAAFundSdf", "qFundCode", row("qFundCode"))
+                If source.Columns.Contains("qSettleID") Then target("SettleID") = row("qSettleID")
+                view.Rows.Add(target)
+            Next
+            Dim result As DataTable = view.Clone()
+            If If(Query, "").Trim() <> "" Then
+                For Each row As DataRow In view.Select(Query)
+                    result.ImportRow(row)
+                Next
+            End If
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUnDeclareCorpEvt() As DsProEqtBo.BoEqtEvtDecTmpDataTable Implements ITransactionService.GetUnDeclareCorpEvt
@@ -246,6 +293,14 @@ Namespace Services
         End Sub
 
         Public Function SBLDeal(ByVal arg0 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal UnitFaceValue As Double, ByVal CP As String, ByVal LendingFeeRate As String, ByVal arg9 As String, ByVal SettleDate As Date) As Boolean Implements ITransactionService.SBLDeal
+            ' A new lending (ZO) or borrowing (ZI) parcel: its own number is both the transaction's and the parcel's, booked on the business date, unsettled.
+            Dim parcelID As String = NextNo("SBL")
+            ' The fee rate comes as the screen shows it, a percentage ("3.50 %" is 0.035) or a plain figure.
+            Dim rate As Decimal = 0
+            Decimal.TryParse(If(LendingFeeRate, "").Replace("%", "").Trim(), Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, rate)
+            If If(LendingFeeRate, "").Contains("%") Then rate /= 100
+            Insert("BoAAAPositionTrn", "qEventTrxID", parcelID, "ParcelID", parcelID, "qProductType", "SBL", "qTrnCode", TranType, "qFundCode", FundCode, "qStockCode", StockCode, "qCPCode", CP,
+                   "TradeDate", TradeDate, "PayDate", SettleDate, "AccDate", Calendar.BizDate(0, 0), "MaturityDate", MaturityDate, "UnitFaceValue", UnitFaceValue, "TranYTM", rate, "SettFlag", "0")
             Return True
         End Function
 

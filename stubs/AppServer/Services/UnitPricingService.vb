@@ -30,11 +30,31 @@ Namespace Services
         End Function
 
         Public Function CreatePaymentJournal(ByVal qFundCode As String, ByVal ValDate As Date, ByVal MngFee As Double, ByVal MngRebate As Double, ByVal TrusteeFee As Double, ByVal Taxation As Double, ByVal AuditorFee As Double, ByVal CustodianFee As Double, ByVal BrokerageFee As Double, ByVal DistriInc As Double, ByVal BankCharges As Double, ByVal CDSTransfer As Double, ByVal OthCharges1 As Double, ByVal OthCharges2 As Double, ByVal LicenseFee As Double, ByVal GSTMngFee As Double, ByVal GSTTrusteeFee As Double, ByVal GSTAuditorFee As Double, ByVal GSTCustFee As Double, ByVal GSTBroFee As Double, ByVal GSTBankCharges As Double, ByVal GSTOtherCharges1 As Double, ByVal GSTOtherCharges2 As Double, ByVal GSTLicenseFee As Double, ByVal UTFlag As Integer, ByRef JournalID As String, ByVal PerformanceFee As Double, ByVal GSTPerformanceFee As Double, ByVal Currency As String, ByVal OthCharges3 As Double, ByVal AUMCharges1 As Double, ByVal AUMCharges2 As Double, ByVal GSTOtherCharges3 As Double, ByVal GSTAUMCharges1 As Double, ByVal GSTAUMCharges2 As Double) As Boolean Implements IUnitPricingService.CreatePaymentJournal
-            Dim total As Double = MngFee + MngRebate + TrusteeFee + Taxation + AuditorFee + CustodianFee + BrokerageFee + DistriInc + BankCharges + CDSTransfer + OthCharges1 + OthCharges2 + OthCharges3 + LicenseFee + PerformanceFee + AUMCharges1 + AUMCharges2 + GSTMngFee + GSTTrusteeFee + GSTAuditorFee + GSTCustFee + GSTBroFee + GSTBankCharges + GSTOtherCharges1 + GSTOtherCharges2 + GSTOtherCharges3 + GSTLicenseFee + GSTPerformanceFee + GSTAUMCharges1 + GSTAUMCharges2
+            ' Each amount paid is journalled on the GL codes the PMT journal setting gives its item (its GST
+            ' codes for the GST on it): the debit code takes the amount, the credit code its reverse. An
+            ' item with no codes set is left out; with nothing to journal no journal is made.
+            Dim amounts As Object() = {"MngFee", MngFee, "", "MngRebate", MngRebate, "", "TrusteeFee", TrusteeFee, "", "Taxation", Taxation, "", "AuditorFee", AuditorFee, "", "CustodianFee", CustodianFee, "", "BrokerageFee", BrokerageFee, "", "DistriInc", DistriInc, "", "BankCharges", BankCharges, "", "CDSTransfer", CDSTransfer, "", "OthCharges1", OthCharges1, "", "OthCharges2", OthCharges2, "", "OthCharges3", OthCharges3, "", "LicenseFee", LicenseFee, "", "PerformanceFee", PerformanceFee, "", "AUMCharges1", AUMCharges1, "", "AUMCharges2", AUMCharges2, "",
+                                       "MngFee", GSTMngFee, "GST", "TrusteeFee", GSTTrusteeFee, "GST", "AuditorFee", GSTAuditorFee, "GST", "CustodianFee", GSTCustFee, "GST", "BrokerageFee", GSTBroFee, "GST", "BankCharges", GSTBankCharges, "GST", "OthCharges1", GSTOtherCharges1, "GST", "OthCharges2", GSTOtherCharges2, "GST", "OthCharges3", GSTOtherCharges3, "GST", "LicenseFee", GSTLicenseFee, "GST", "PerformanceFee", GSTPerformanceFee, "GST", "AUMCharges1", GSTAUMCharges1, "GST", "AUMCharges2", GSTAUMCharges2, "GST"}
+            Dim lines As New List(Of Object())
+            For i As Integer = 0 To amounts.Length - 3 Step 3
+                Dim amount As Double = CDbl(amounts(i + 1))
+                If amount = 0 Then Continue For
+                Dim setting As DataRow = PlainRows("BoAAAUPricingJournalSdf", "JournalGrp", "PMT", "Items", amounts(i)).Rows.Cast(Of DataRow).FirstOrDefault()
+                If setting Is Nothing Then Continue For
+                Dim debit As String = If(Text(setting(amounts(i + 2) & "DebitGLCode")), "")
+                Dim credit As String = If(Text(setting(amounts(i + 2) & "CreditGLCode")), "")
+                If debit = "" OrElse credit = "" Then Continue For
+                lines.Add({debit, amount, amounts(i + 2) & amounts(i)})
+                lines.Add({credit, -amount, amounts(i + 2) & amounts(i)})
+            Next
             JournalID = ""
-            If total = 0 Then Return True
+            If lines.Count = 0 Then Return True
+            ' "Fund Currency" stands for the fund's own currency.
+            If Currency = "Fund Currency" Then Currency = Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", qFundCode)
             JournalID = NextNo("JV")
-            Insert("BoAAAManualJournalTrn", "GLKey", NextNo("MAN"), "JournalID", JournalID, "GLCode", "500000", "qFundCode", qFundCode, "qCurrencyCode", Currency, "AccDate", ValDate.Date, "Description", "Unit pricing payment", "Amount", -total, "UnitPricingFlag", 500, "ApprovalStatus", "P", "KeyInDate", Now)
+            For Each line As Object() In lines
+                Insert("BoAAAManualJournalTrn", "GLKey", NextNo("MAN"), "JournalID", JournalID, "GLCode", line(0), "qFundCode", qFundCode, "qCurrencyCode", Currency, "AccDate", ValDate.Date, "Description", "Unit pricing payment " & CStr(line(2)), "Amount", line(1), "UnitPricingFlag", 500, "ApprovalStatus", "P", "KeyInDate", Now)
+            Next
             Return True
         End Function
 
@@ -55,7 +75,12 @@ Namespace Services
         End Function
 
         Public Function DeleteMultipleOpenStateUnitPricing() As Boolean Implements IUnitPricingService.DeleteMultipleOpenStateUnitPricing
-            Delete("BoAAAUPricingTrn", "CloseFlag", "N")
+            ' Each fund keeps its earliest open pricing row; the later open ones are removed.
+            For Each fund In PlainRows("BoAAAUPricingTrn", "CloseFlag", "N").Rows.Cast(Of DataRow).GroupBy(Function(r) Text(r("qFundCode")))
+                For Each extra As DataRow In fund.OrderBy(Function(r) CDate(ToType(r("qValDate"), GetType(Date)))).Skip(1)
+                    Delete("BoAAAUPricingTrn", "qFundCode", fund.Key, "qValDate", extra("qValDate"), "CloseFlag", "N")
+                Next
+            Next
             Return True
         End Function
 
@@ -99,8 +124,16 @@ Namespace Services
             Return WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable, "qValDate", ValDate.Date, "qCurrencyCode", AllOr(Currency), "UPMethod", 4)
         End Function
 
-        Public Function GetMultipleOpenStateUnitPricingList(ByVal IsLastPrice As Boolean) As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable Implements IUnitPricingService.GetMultipleOpenStateUnitPricingList
-            Return FilteredFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable, "CloseFlag", "N")
+        Public Function GetMultipleOpenStateUnitPricingList(ByRef IsLastPrice As Boolean) As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable Implements IUnitPricingService.GetMultipleOpenStateUnitPricingList
+            ' The open (CloseFlag N) pricing rows of each fund that has more than one; the flag tells whether any fund has.
+            Dim result As DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable = FilteredFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable, "CloseFlag", "N")
+            Dim funds As List(Of String) = result.Rows.Cast(Of DataRow).GroupBy(Function(r) Text(r("qFundCode"))).Where(Function(g) g.Count() > 1).Select(Function(g) g.Key).ToList()
+            For Each row As DataRow In result.Select("", "qFundCode, qValDate")
+                If Not funds.Contains(Text(row("qFundCode"))) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            IsLastPrice = result.Rows.Count > 0
+            Return result
         End Function
 
         Public Function GetRebateList(ByVal qFundCode As String, ByVal ValDate As Date) As DataTable Implements IUnitPricingService.GetRebateList
@@ -166,11 +199,24 @@ Namespace Services
         End Function
 
         Public Function GetUnitPricingTrnByCompanyByState(ByVal qFundCode As String, ByVal CloseFlag As String, ByVal IsCompany As Boolean, ByVal ValDate As Date, ByVal Cycle As Integer, ByVal Foreign As String, ByVal StateList As String, ByVal UTFlag As String) As DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable Implements IUnitPricingService.GetUnitPricingTrnByCompanyByState
-            Return WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable, "qFundCode", AllOr(qFundCode), "qValDate", ValDate.Date)
+            Dim result As DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable = WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable, "qFundCode", AllOr(qFundCode), "qValDate", ValDate.Date)
+            ' LastValDate: the fund's latest pricing date before this one (none: the date itself).
+            If Not result.Columns.Contains("LastValDate") Then result.Columns.Add("LastValDate", GetType(Date))
+            For Each row As DataRow In result.Rows
+                Dim earlier = PlainRows("BoAAAUPricingTrn", "qFundCode", row("qFundCode")).Rows.Cast(Of DataRow).Select(Function(r) CDate(ToType(r("qValDate"), GetType(Date)))).Where(Function(d) d < ValDate.Date)
+                row("LastValDate") = If(earlier.Any(), earlier.Max(), ValDate.Date)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUnitPricingTrnByDateByFund(ByVal qFundCode As String, ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingTrnDataTable Implements IUnitPricingService.GetUnitPricingTrnByDateByFund
-            Return WideRows(New DsProGenUp.BoAAAUPricingTrnDataTable, "qFundCode", qFundCode, "qValDate", ValDate.Date)
+            ' The record carries every field the pricing field list names (one never stored reads empty).
+            Dim result As DsProGenUp.BoAAAUPricingTrnDataTable = WideRows(New DsProGenUp.BoAAAUPricingTrnDataTable, "qFundCode", qFundCode, "qValDate", ValDate.Date)
+            For Each field As DataRow In PlainRows("BoAAAUPricingField").Rows
+                If Text(field("UPricingFieldName")) <> "" AndAlso Not result.Columns.Contains(Text(field("UPricingFieldName"))) Then result.Columns.Add(Text(field("UPricingFieldName")), GetType(String))
+            Next
+            Return result
         End Function
 
         Public Function GetUnitPricingtrnByDateNFile(ByVal ValDate As Date, ByVal FileType As String) As DsProGenUp.sp_RptUPricingTrnSelectByDateDataTable Implements IUnitPricingService.GetUnitPricingtrnByDateNFile
@@ -266,6 +312,8 @@ Namespace Services
         End Sub
 
         Public Sub UpdateUnitPricingTrnByDateByFundDynamic(ByVal FieldName As String, ByVal Value As String, ByVal qFundCode As String, ByVal ValDate As Date, ByVal IsNumeric As Boolean, ByVal Condition As String) Implements IUnitPricingService.UpdateUnitPricingTrnByDateByFundDynamic
+            ' With a condition the name is a pricing field's caption, read through the field list ("AND GroupID = 'PARM'").
+            If If(Condition, "").Trim() <> "" Then FieldName = If(Find("UPricingFieldName", "BoAAAUPricingField", "UPricingColName", FieldName, Condition), FieldName)
             Upsert("BoAAAUPricingTrn", 2, "qFundCode", qFundCode, "qValDate", ValDate.Date, FieldName, If(IsNumeric, CObj(Val(Value)), Value))
         End Sub
 
@@ -275,6 +323,10 @@ Namespace Services
         End Function
 
         Public Function UpdateUPricingSwitchTrn(ByVal dt As DsProGenUp.BoAAAUPricingSwitchTrnDataTable) As Boolean Implements IUnitPricingService.UpdateUPricingSwitchTrn
+            ' A switch sent again (same date, funds and base fund) replaces the one stored.
+            For Each row As DsProGenUp.BoAAAUPricingSwitchTrnRow In dt
+                If row.RowState = DataRowState.Added Then Delete("BoAAAUPricingSwitchTrn", "qValDate", row.qValDate.Date, "FundFrom", row.FundFrom, "FundTo", row.FundTo, "RefFundCode", row.RefFundCode)
+            Next
             Save(dt)
             Return True
         End Function

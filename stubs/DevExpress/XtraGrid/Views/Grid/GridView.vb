@@ -53,7 +53,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             g.MultiSelect = IsMultiSelect() AndAlso Not IsCheckBoxSelect()
             g.RowHeadersVisible = OptionsView.ShowIndicator
             If IndicatorWidth > 0 Then g.RowHeadersWidth = Math.Max(IndicatorWidth, 4)
-            g.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            ' Fixed (frozen) columns can't be filled under Mono's DataGridView: the columns keep their widths then.
+            g.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth AndAlso Not g.Columns.Cast(Of DataGridViewColumn).Any(Function(dc) dc.Frozen), DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             If RowHeight > 0 Then g.RowTemplate.Height = RowHeight
             If Appearance.EvenRow.BackColor <> System.Drawing.Color.Empty AndAlso OptionsView.EnableAppearanceEvenRow Then
                 g.AlternatingRowsDefaultCellStyle.BackColor = Appearance.EvenRow.BackColor
