@@ -87,6 +87,28 @@ Public Class ExportAndUploadScreensTests
         Assert.Equal({"100", "-25", "25"}, daily)
     End Sub
 
+    ' CASH > Working > Cash Projection Summary, a cell double-clicked: refused while Cumulative is ticked;
+    ' once it is not, the drill-down lists that fund's flows settling on the cell's date.
+    <Fact>
+    Public Sub CashProjectionSummaryDrillsDownToTheCellsFundAndDate()
+        SignIn()
+        Dim UC As New UCRCCashProjectionSummary
+        Dim daily As String() = Nothing
+        Dim drilled As DataTable = Nothing
+        Tab(UC, "Cash Flow Projection",
+            Sub()
+                Press(UC, "btnLoad")
+                DoubleClickPivot(UC, "FUNDCD", "2026-03-02")
+                Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
+                daily = PivotCells(UC, "FUNDCD", "Placement", "2026-03-02", "2026-03-03")
+                WhenShown(Of FormRCCashProjectionDrillDown)(Sub(f) drilled = CType(Find(Of GridControl)(f, "GridControl1").DataSource, DataTable))
+                DoubleClickPivot(UC, "FUNDCD", "2026-03-02")
+            End Sub)
+        Assert.Equal({"To show details, you must uncheck Cumalative Running Total."}, Messages.ToArray())
+        Assert.Equal({"380", "80"}, daily)
+        Assert.Equal({"CDT01 500", "CDT02 -120"}, drilled.Rows.Cast(Of DataRow).Select(Function(r) r("qTranID") & " " & CDec(r("AmountSC")).ToString("0")).OrderBy(Function(x) x).ToArray())
+    End Sub
+
     ' CASH > Working > Cash Projection Summary, To Excel: the pivot the screen shows is written to the
     ' .xlsx the user names, its figures as numbers.
     <Fact>
@@ -207,6 +229,15 @@ Public Class ExportAndUploadScreensTests
         Dim row As DataRow = shown.Rows.Cast(Of DataRow).Single(Function(r) Convert.ToString(r("Fund Code")) = fundCode AndAlso Convert.ToString(r("Category")) = category)
         Return dates.Select(Function(d) Convert.ToString(row(shown.Columns.Cast(Of DataColumn).Single(Function(c) c.ColumnName.StartsWith(d))))).ToArray()
     End Function
+
+    ''' <summary>Double-clicks the pivot's cell of the fund's row and the date's column, as the user does.</summary>
+    Private Shared Sub DoubleClickPivot(ByVal root As Control, ByVal fundCode As String, ByVal day As String)
+        Dim cells As DataGridView = Find(Of DevExpress.XtraPivotGrid.PivotGridControl)(root, "PivotGridControl1").Controls.OfType(Of DataGridView)().First()
+        Dim shown As DataTable = CType(cells.DataSource, DataTable)
+        Dim row As Integer = shown.Rows.IndexOf(shown.Rows.Cast(Of DataRow).First(Function(r) Convert.ToString(r("Fund Code")) = fundCode))
+        Dim column As Integer = shown.Columns.IndexOf(shown.Columns.Cast(Of DataColumn).First(Function(c) c.ColumnName.StartsWith(day)))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cells, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
 
     ''' <summary>Writes a sheet made for the try (headers in row 1, then the rows) and returns its path.</summary>
     Private Shared Function Sheet(ByVal headers() As String, ByVal ParamArray rows()() As Object) As String

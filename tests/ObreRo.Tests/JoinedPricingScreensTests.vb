@@ -240,7 +240,8 @@ Public Class JoinedPricingScreensTests
 
     ' UNIT PRICING > Process Unit Pricing > Fund Income Dist.: the events going ex on the pricing date
     ' are listed; New keeps an event with no fund unsaved, adds a distribution type through the UTF
-    ' attribute form (+ of the type box), works out the net distribution and saves the event; an event
+    ' attribute form (+ of the type box), takes the fund's company as supplier, picks the type from
+    ' the DistType list, works out the net distribution and saves the event; an event
     ' double-clicked in the list is loaded, changed and listed again.
     <Fact>
     Public Sub FundIncomeDistributionIsAddedWithItsNetAmountAndEditedFromTheList()
@@ -249,6 +250,7 @@ Public Class JoinedPricingScreensTests
         Dim listed As List(Of String) = Nothing, listedAfterNew As List(Of String) = Nothing
         Dim stillOpenWhenRefused As Boolean = False, netShown As Decimal, perUnitShown As Decimal
         Dim loadedDescription As String = Nothing, listedAgain As DataTable = Nothing
+        Dim supplierShown As Object = Nothing, shownOnFund As List(Of String) = Nothing, typesListed As List(Of String) = Nothing
         OpenTab(uc, "Process Unit Pricing", Sub()
                                                 uc.DateEditPricingDate.DateTime = #2031-06-16#
                                                 WhenShown(Of FormUnitPricingFundIncomeDist)(Sub(list)
@@ -262,9 +264,13 @@ Public Class JoinedPricingScreensTests
                                                                                                                                                                                          a.BtnSave.PerformClick()
                                                                                                                                                                                      End Sub)
                                                                                                                                                    f.cmbDistType.PerformClick(f.cmbDistType.Properties.Buttons(2))
+                                                                                                                                                   Dim before As Integer = Messages.Count
                                                                                                                                                    f.cmbFundCode.SetMyValue("FUND04")
-                                                                                                                                                   f.cmbSupplierCode.SetMyValue("CUST02")
-                                                                                                                                                   f.cmbDistType.SetMyValue("SPCL")
+                                                                                                                                                   supplierShown = f.cmbSupplierCode.EditValue
+                                                                                                                                                   shownOnFund = Messages.Skip(before).ToList()
+                                                                                                                                                   f.cmbDistType.PerformClick(f.cmbDistType.Properties.Buttons(1))
+                                                                                                                                                   typesListed = CType(f.cmbDistType.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Attribute"))).ToList()
+                                                                                                                                                   f.cmbDistType.ItemIndex = typesListed.IndexOf("SPCL")
                                                                                                                                                    f.txtDescription.Text = "Year-end distribution"
                                                                                                                                                    f.txtDistNo.Text = "2"
                                                                                                                                                    f.dtpExDate.EditValue = #2031-06-16#
@@ -300,6 +306,10 @@ Public Class JoinedPricingScreensTests
         Dim added As DataRow = Assert.Single(AppServer.Store.Table("aaAAAFundIncomeDistEvent").Select("Description = 'Year-end distribution'"))
         Assert.Contains(Messages, Function(m) m = "New Fund Income Distribution Event ID created: " & CStr(added("qEventID")))
         Assert.Equal("SPCL", CStr(added("DistType")))
+        Assert.Equal("FDR", supplierShown)
+        Assert.Empty(shownOnFund)
+        Assert.Equal({"CAP", "INC", "SPCL"}, typesListed.ToArray())
+        Assert.Equal("FDR", CStr(added("SupplierCode")))
         Assert.Equal(11120D, Convert.ToDecimal(added("NetDistAmount")))
         Assert.Equal(3, listedAfterNew.Count)
         Assert.Contains(CStr(added("qEventID")), listedAfterNew)

@@ -237,6 +237,90 @@ Public Class PricingAndCashServiceScreensTests
         Assert.Equal("100000", CStr(afterSave.Select("qFundCode = 'FUND02'")(0)("BufferAbsolute")))
     End Sub
 
+    ' CASH > Non-Omnibus Placement, Settlement: the placements of the currency maturing are listed (not
+    ' those of another currency); two are settled, one with its interest adjusted (confirmed), the
+    ' adjusted income is stored and Load All lists both as settled.
+    <Fact>
+    Public Sub MaturingPlacementsAreSettledAndListedAsSettled()
+        SignIn()
+        Dim uc As New UcRCBoCashPlacement()
+        Dim maturing As List(Of String) = Nothing
+        Dim reloaded As DataTable = Nothing
+        OpenTab(uc, "Non-Omnibus Placement", Sub()
+                                                 uc.CmbCurrency.SetMyValue("MYR")
+                                                 Press(uc, "btnLoadAll")
+                                                 maturing = Listed(uc.grdCshTrn, "qEventTrxID")
+                                                 Dim rowOf = Function(id As String) Enumerable.Range(0, uc.GridView1.RowCount).First(Function(i) CStr(uc.GridView1.GetRowCellValue(i, "qEventTrxID")) = id)
+                                                 uc.GridView1.SetRowCellValue(rowOf("PLSNO01"), "Selection", True)
+                                                 uc.GridView1.SetRowCellValue(rowOf("PLSNO01"), "TranIncomeAdj", 150)
+                                                 uc.GridView1.SetRowCellValue(rowOf("PLSNO02"), "Selection", True)
+                                                 Answers.Enqueue(DialogResult.Yes)
+                                                 Press(uc, "btnSettlement")
+                                                 Press(uc, "btnLoadAll")
+                                                 reloaded = CType(uc.grdCshTrn.DataSource, DataTable)
+                                             End Sub)
+        Assert.Contains("PLSNO01", maturing)
+        Assert.Contains("PLSNO02", maturing)
+        Assert.DoesNotContain("PLSNO03", maturing)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgConfirmSettle & "PLSNO01, Amount : " & 1000150.0.ToString("N"), Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "2" & MainMdl.MYLanguage.Str_MsgSettledSuccessful, Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "1" & MainMdl.MYLanguage.Str_MsgInterestAdjustSuccessful, Messages)
+        Assert.True(CBool(reloaded.Select("qEventTrxID = 'PLSNO01'")(0)("Settled")))
+        Assert.True(CBool(reloaded.Select("qEventTrxID = 'PLSNO02'")(0)("Settled")))
+        Dim income As DataRow = AppServer.Store.Table("BoAAAPositionTrn").Select("qEventTrxID = 'PLSNO01'").Single()
+        Assert.Equal(-150D, CDec(income("TranIncome")))
+        Assert.Equal(1000150D, CDec(income("SCNetProceed")))
+    End Sub
+
+    ' CASH > Non-Omnibus Placement > Email Slip: the form opens on ALLFUNDS, which lists nothing and has
+    ' "No data to send."; a fund group lists its funds' placements; the server refuses a recipient that is
+    ' no e-mail address (the form shows why and stays open), then mails the slip to a good one: an .eml
+    ' with the placements in the server's Outbox, and "Sent!".
+    <Fact>
+    Public Sub PlacementSlipOfAFundGroupIsMailed()
+        SignIn()
+        Dim outbox As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppServerFiles", "Outbox")
+        IO.Directory.CreateDirectory(outbox)
+        Dim before As String() = IO.Directory.GetFiles(outbox, "*.eml")
+        Dim uc As New UcRCBoCashPlacement()
+        Dim slipIds As List(Of String) = Nothing
+        Dim mailsAfterRefusal As Integer = -1
+        Dim refusal As String = Nothing
+        OpenTab(uc, "Non-Omnibus Placement", Sub()
+                                                 OnDialog(Of FormEmailPlacementSlip)(Sub(f)
+                                                                                         f.btnConfirm.PerformClick()
+                                                                                         f.cmbFundGrpCode.SetMyValue("SLIPGRP")
+                                                                                         slipIds = ListedIn(f.GridControl1, "qCshTrnID")
+                                                                                         f.txtSubject.Text = "Placement slip SLIPGRP"
+                                                                                         f.txtSendTo.Text = "treasury desk"
+                                                                                         f.txtCC.Text = "dealer@fund.example"
+                                                                                         f.txtLine1.Text = "Dear Sir/Madam,"
+                                                                                         f.txtLine2.Text = "Please find today's placements below."
+                                                                                         Answers.Enqueue(DialogResult.Yes)
+                                                                                         f.btnConfirm.PerformClick()
+                                                                                         mailsAfterRefusal = IO.Directory.GetFiles(outbox, "*.eml").Length
+                                                                                         refusal = Messages.LastOrDefault()
+                                                                                         f.txtSendTo.Text = "treasury@bank.example"
+                                                                                         Answers.Enqueue(DialogResult.Yes)
+                                                                                         f.btnConfirm.PerformClick()
+                                                                                     End Sub)
+                                                 uc.btnEmailPlacementSlip.PerformClick()
+                                             End Sub)
+        ThrowDialogFailure()
+        Assert.Contains("No data to send.", Messages)
+        Assert.Equal(New List(Of String) From {"SLIP01", "SLIP02"}, slipIds.OrderBy(Function(id) id).ToList())
+        Assert.Equal(before.Length, mailsAfterRefusal)
+        Assert.Contains("e-mail address", refusal)
+        Assert.Contains("Sent!", Messages)
+        Dim written As String = Assert.Single(IO.Directory.GetFiles(outbox, "*.eml").Except(before))
+        Dim mail As String = IO.File.ReadAllText(written)
+        Assert.Contains("To: treasury@bank.example", mail)
+        Assert.Contains("Placement slip SLIPGRP", mail)
+        Assert.Contains("250,000.00", mail)
+        Assert.Contains("125,000.00", mail)
+        Assert.Contains("PlacementSlip_SLIPGRP.xlsx", mail)
+    End Sub
+
     ' PORTFOLIO > Yield Curve: Search needs a benchmark; a date with no curve gives a first tenor row,
     ' whose yield is saved, and searching the date again lists it (the other dates are not listed).
     <Fact>

@@ -356,8 +356,8 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
     End Sub
 
-    ' CASH > Cash Projection Listing: Load Cash Flow lists the projected cash flows of every fund when the
-    ' fund is left blank, and only the chosen fund's otherwise.
+    ' CASH > Cash Projection Listing: Load Cash Flow lists the cash flows settling on the date chosen, of every
+    ' fund when the fund is left blank, and only the chosen fund's otherwise.
     <Fact>
     Public Sub CashProjectionListingListsAllFundsOrTheChosenOne()
         SignIn()
@@ -366,13 +366,17 @@ Public Class ScreensOfPiece5Tests
                 Sub()
                     Dim view As GridView = ViewOf(UC, "grdTrn")
                     Dim fund As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode")
+                    Dim settleDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtSettleDate")
                     fund.SetMyValue("")
+                    settleDate.DateTime = New Date(2026, 1, 2)
                     Press(UC, "btnLoadAll")
+                    ' All funds, settling on the date chosen: FUND02's flow of the 3rd is not listed.
                     Dim funds As List(Of String) = Listed(view, "qFundCode")
                     Assert.Contains("FUND01", funds)
-                    Assert.Contains("FUND02", funds)
+                    Assert.DoesNotContain("FUND02", funds)
 
                     fund.SetMyValue("FUND02")
+                    settleDate.DateTime = New Date(2026, 1, 3)
                     Press(UC, "btnLoadAll")
                     Assert.NotEqual(0, view.RowCount)
                     Assert.Equal({"FUND02"}, Listed(view, "qFundCode").Distinct().ToArray())

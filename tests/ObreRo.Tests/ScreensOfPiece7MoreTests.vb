@@ -168,6 +168,7 @@ Public Class ScreensOfPiece7MoreTests
                                                                                                        drilled.Add(CDate(r("InterestDate")).ToString("yyyy-MM-dd") & "|" & CStr(r("qFundCode")) & "|" & CDec(r("DailyInterest")).ToString("0.00"))
                                                                                                    Next
                                                                                                End Sub)
+                                                      CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
                                                       DoubleClickGrid(grid)
                                                   End Sub)
         Assert.Equal(0, storedWithoutMaster)

@@ -223,6 +223,42 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal(groups.Rows.Count + 1, groupsAfterNew)
     End Sub
 
+    ' CASH > Omnibus Placement > Settlement: the maturing placements are listed under their payment
+    ' entity; settling the group (one placement's interest adjusted, confirmed) settles both and stores
+    ' the adjusted income, and the settlement opened again lists them as settled.
+    <Fact>
+    Public Sub OmnibusMaturitiesAreSettledAndListedAsSettled()
+        SignIn()
+        Dim UC As New ObreRo.UCRCOmnibusPlacement
+        Dim before As DataTable = Nothing
+        Dim after As DataTable = Nothing
+        ' the screen and the settlement it opens are tabs of the program's own tab host, as the ribbon handler adds them
+        Dim host As ObreRo.FormRadarPortFolioMain = ObreRo.My.MyProject.Forms.FormRadarPortFolioMain
+        host.AddUC(UC, "Omnibus Placement")
+        RunModal(host, Sub()
+            Press(UC, "btnMaturity")
+            Dim maturity As ObreRo.UcRCOmnibusMaturity = AllControls(host).OfType(Of ObreRo.UcRCOmnibusMaturity)().Last()
+            Dim placements As DataTable = CType(maturity.gcGroup.DataSource, DataTable).DataSet.Tables(1)
+            before = placements.Copy()
+            maturity.GridView1.SetRowCellValue(RowOf(maturity.GridView1, "PaymentEntity", "PE02"), "Selection", True)
+            ' the interest adjustment, in the placement row the group's detail view edits
+            placements.Select("qEventTrxID = 'PLSOM01'")(0)("Adjustment") = 1300
+            Answers.Enqueue(DialogResult.Yes)
+            Press(maturity, "btnUpload")
+            ' opened again (as the button creates it)
+            after = CType(New ObreRo.UcRCOmnibusMaturity().gcGroup.DataSource, DataTable).DataSet.Tables(1).Copy()
+        End Sub)
+        StopDashboard(host)
+        Assert.False(CBool(before.Select("qEventTrxID = 'PLSOM01'")(0)("Settled")))
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgConfirmSettle & "PLSOM01, Amount : " & 501300.0.ToString("N"), Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "2" & MainMdl.MYLanguage.Str_MsgSettledSuccessful, Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "1" & MainMdl.MYLanguage.Str_MsgInterestAdjustSuccessful, Messages)
+        Assert.True(CBool(after.Select("qEventTrxID = 'PLSOM01'")(0)("Settled")))
+        Assert.True(CBool(after.Select("qEventTrxID = 'PLSOM02'")(0)("Settled")))
+        Assert.Equal(-1300D, CDec(StoreRow("BoAAAPositionTrn", "qEventTrxID = 'PLSOM01'")("TranIncome")))
+        Assert.Equal(501300D, CDec(StoreRow("BoAAAPositionTrn", "qEventTrxID = 'PLSOM01'")("SCNetProceed")))
+    End Sub
+
     ' CASH > Omnibus Placement, Group Exception: a sheet whose placements take a fund past its cash
     ' available is refused; one within it is listed as placements (rate as a fraction, proceeds
     ' negative) and uploaded.

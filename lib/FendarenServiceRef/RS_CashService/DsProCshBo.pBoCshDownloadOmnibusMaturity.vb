@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of pBoCshDownloadOmnibusMaturityRow)
 
             Public Sub New()
-                MyBase.New("pBoCshDownloadOmnibusMaturity", "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qStockCode", GetType(String), "SettFlag", GetType(Int32), "SettleGroup", GetType(String), "TranIncome", GetType(Decimal), "TranYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "Adjustment", GetType(String), "Settled", GetType(String), "Total", GetType(Decimal))
+                MyBase.New("pBoCshDownloadOmnibusMaturity", "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qStockCode", GetType(String), "SettFlag", GetType(Int32), "SettleGroup", GetType(String), "TranIncome", GetType(Decimal), "TranYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal))
             End Sub
 
             Public Function NewpBoCshDownloadOmnibusMaturityRow() As pBoCshDownloadOmnibusMaturityRow

@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of BoAAAPositionMstHstRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionMstHst", "Description", GetType(String))
+                MyBase.New("BoAAAPositionMstHst", "Description", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String))
             End Sub
 
             Public Function NewBoAAAPositionMstHstRow() As BoAAAPositionMstHstRow

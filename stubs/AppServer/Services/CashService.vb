@@ -41,7 +41,14 @@ Namespace Services
         End Function
 
         Public Function DownloadMaturity(ByVal Currency As String, ByVal BizDate As Date, ByVal BizDate2 As Date, ByVal LazBizDate As Date, ByVal SecDesc As String, ByVal FundCode As String, ByVal Trustee As String, ByVal U_ID As String) As DataTable Implements ICashService.DownloadMaturity
-            Return Filtered(Table("BoCshPositionMstHst").Clone())
+            ' The maturing placements of the currency (and fund, when one is given), amounts, flag and dates typed.
+            Dim result As DataTable = Table("BoCshPositionMstHst").Clone()
+            For Each column As DataColumn In result.Columns
+                If {"UnitFaceValue", "TranIncome", "TranYTM", "BufferAbsolute", "BufferPercentage", "CshTrnAccruedValuation"}.Contains(column.ColumnName) Then column.DataType = GetType(Decimal)
+                If column.ColumnName = "SettFlag" Then column.DataType = GetType(Integer)
+                If column.ColumnName.EndsWith("Date") Then column.DataType = GetType(Date)
+            Next
+            Return Filtered(result, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode)
         End Function
 
         Public Function DownloadMaturityProposeDeal(ByVal g_CurrentCompanyID As String, ByVal ValueDate As Date, ByVal StringValue As String) As DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable Implements ICashService.DownloadMaturityProposeDeal
@@ -49,7 +56,13 @@ Namespace Services
         End Function
 
         Public Function DownloadOmnibusMaturity(ByVal g_CurrentCompanyID As String, ByVal BizDate As Date) As DsProCshBo.pBoCshDownloadOmnibusMaturityDataTable Implements ICashService.DownloadOmnibusMaturity
-            Return Filtered(New DsProCshBo.pBoCshDownloadOmnibusMaturityDataTable, "qCompanyID", g_CurrentCompanyID)
+            ' The maturing placements settled through an omnibus group (one of no group is not one).
+            Dim result As DsProCshBo.pBoCshDownloadOmnibusMaturityDataTable = Filtered(New DsProCshBo.pBoCshDownloadOmnibusMaturityDataTable, "qCompanyID", g_CurrentCompanyID)
+            For Each row As DataRow In result.Select("SettleGroup IS NULL")
+                row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function DownloadPlacement(ByVal g_CurrentCompanyID As String, ByVal MaturityDate As Date, ByVal CPCode As String, ByVal FundCode As String, ByVal arg4 As Integer, ByVal Currency As String, ByVal U_ID As String) As DsProCshFo.FoCshPositionTrnDataTable Implements ICashService.DownloadPlacement

@@ -33,8 +33,78 @@ Namespace Services
             Return True
         End Function
 
+        ''' <summary>
+        ''' Mails the fund group's placement slip as the server does, short of the network: the placements
+        ''' listed for the group but the breached ones (Uploaded B), in the body after the five lines and in
+        ''' an attachment of the format asked (EXCEL: a workbook, else a PDF), to SendTo and CC, written as an
+        ''' .eml file into the server's Outbox folder (AppServerFiles/Outbox of the temporary directory, where
+        ''' Files keeps the server's files). Answers DONE, else the reason it was not sent.
+        ''' </summary>
         Public Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarCashService.EmailPlacementSlip
-            Return ""
+            Try
+                Dim slip As New DataTable("PlacementSlip")
+                For Each name As String In {"Fund", "Counterparty", "Stock", "Trade Date", "Maturity Date", "Tenor", "Face Value", "Rate"}
+                    slip.Columns.Add(name, GetType(String))
+                Next
+                Dim shown = Function(value As Object, format As String) If(IsDBNull(value), "", CType(value, IFormattable).ToString(format, Globalization.CultureInfo.InvariantCulture))
+                For Each p As DsProCshFo.FoCshPositionTrnRow In GroupPlacements(FundGrpCode).Rows
+                    If p.Uploaded = "B" Then Continue For
+                    slip.Rows.Add(p("qFundCode"), p("qCPCode"), p("qStockCode"), shown(p("TradeDate"), "dd-MMM-yyyy"), shown(p("MaturityDate"), "dd-MMM-yyyy"), shown(p("Tenor"), "0"), shown(p("FaceValue"), "#,##0.00"), shown(p("Rate"), "0.####"))
+                Next
+                If slip.Rows.Count = 0 Then Return "No placement of fund group " & FundGrpCode & " to send."
+                Dim table As New List(Of String) From {String.Join(" | ", slip.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))}
+                table.AddRange(slip.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" | ", r.ItemArray)))
+                Dim excel As Boolean = String.Equals(arg9, "EXCEL", StringComparison.OrdinalIgnoreCase)
+                Using mail As New Net.Mail.MailMessage(), stream As New IO.MemoryStream()
+                    mail.From = New Net.Mail.MailAddress("obrero@localhost")
+                    mail.To.Add(SendTo)
+                    If Not String.IsNullOrWhiteSpace(CC) Then mail.CC.Add(CC)
+                    mail.Subject = Subject
+                    mail.Body = String.Join(vbCrLf, {Line1, Line2, Line3, Line4, Line5, ""}.Concat(table))
+                    If excel Then
+                        Using wb As New ClosedXML.Excel.XLWorkbook()
+                            wb.AddWorksheet("Placement Slip").Cell(1, 1).InsertTable(slip)
+                            wb.SaveAs(stream)
+                        End Using
+                    Else
+                        Dim pdf As Byte() = SlipPdf(table)
+                        stream.Write(pdf, 0, pdf.Length)
+                    End If
+                    stream.Position = 0
+                    mail.Attachments.Add(New Net.Mail.Attachment(stream, "PlacementSlip_" & FundGrpCode & If(excel, ".xlsx", ".pdf")))
+                    Dim outbox As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppServerFiles", "Outbox")
+                    IO.Directory.CreateDirectory(outbox)
+                    Using smtp As New Net.Mail.SmtpClient() With {.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.SpecifiedPickupDirectory, .PickupDirectoryLocation = outbox}
+                        smtp.Send(mail)
+                    End Using
+                End Using
+                Return "DONE"
+            Catch ex As Exception
+                Return ex.Message
+            End Try
+        End Function
+
+        ''' <summary>A one-page PDF (landscape A4, Courier) of the lines given.</summary>
+        Private Shared Function SlipPdf(ByVal lines As IEnumerable(Of String)) As Byte()
+            Dim content As New System.Text.StringBuilder("BT /F1 9 Tf 40 555 Td 12 TL")
+            For Each line As String In lines
+                content.Append(" (").Append(line.Replace("\", "\\").Replace("(", "\(").Replace(")", "\)")).Append(") '")
+            Next
+            content.Append(" ET")
+            Dim objects As String() = {"<< /Type /Catalog /Pages 2 0 R >>", "<< /Type /Pages /Kids [3 0 R] /Count 1 >>", "<< /Type /Page /Parent 2 0 R /MediaBox [0 0 842 595] /Resources << /Font << /F1 4 0 R >> >> /Contents 5 0 R >>", "<< /Type /Font /Subtype /Type1 /BaseFont /Courier >>", "<< /Length " & content.Length & " >>" & vbLf & "stream" & vbLf & content.ToString() & vbLf & "endstream"}
+            Dim pdf As New System.Text.StringBuilder("%PDF-1.4" & vbLf)
+            Dim offsets As New List(Of Integer)
+            For i As Integer = 0 To objects.Length - 1
+                offsets.Add(pdf.Length)
+                pdf.Append(i + 1).Append(" 0 obj" & vbLf).Append(objects(i)).Append(vbLf & "endobj" & vbLf)
+            Next
+            Dim xref As Integer = pdf.Length
+            pdf.Append("xref" & vbLf & "0 " & (objects.Length + 1) & vbLf & "0000000000 65535 f " & vbLf)
+            For Each offset As Integer In offsets
+                pdf.Append(offset.ToString("0000000000")).Append(" 00000 n " & vbLf)
+            Next
+            pdf.Append("trailer << /Size " & (objects.Length + 1) & " /Root 1 0 R >>" & vbLf & "startxref" & vbLf & xref & vbLf & "%%EOF")
+            Return System.Text.Encoding.ASCII.GetBytes(pdf.ToString())
         End Function
 
         Public Sub FENNODEXCashFlowInsertDeleteCCCBRPFP(ByVal ceTodayPlacement As Boolean, ByVal ceCBCC As Boolean, ByVal ceExcludeUnsettle As Boolean) Implements IRadarCashService.FENNODEXCashFlowInsertDeleteCCCBRPFP
@@ -45,7 +115,21 @@ Namespace Services
         End Function
 
         Public Function GetAllPlacementExceptCbyFundGrpCode(ByVal FundGrpCode As String) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetAllPlacementExceptCbyFundGrpCode
-            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable, "qFundGrpCode", FundGrpCode)
+            Return GroupPlacements(FundGrpCode)
+        End Function
+
+        ''' <summary>
+        ''' The placements of the group's funds (aaAAAFundGrpAssignSdf) but the cancelled ones (Uploaded C);
+        ''' a placement stored with no Uploaded code answers "" (the server's column holds one for each).
+        ''' </summary>
+        Private Function GroupPlacements(ByVal FundGrpCode As String) As DsProCshFo.FoCshPositionTrnDataTable
+            Dim funds As New HashSet(Of String)(PlainRows("aaAAAFundGrpAssignSdf", "qFundGrpCode", If(FundGrpCode, "")).Rows.Cast(Of DataRow).Select(Function(g) If(Text(g("qFundCode")), "").Trim()), StringComparer.OrdinalIgnoreCase)
+            Dim result = RowsWhere(New DsProCshFo.FoCshPositionTrnDataTable, Function(row) funds.Contains(If(Text(row("qFundCode")), "").Trim()) AndAlso Not (row.Table.Columns.Contains("Uploaded") AndAlso Same(row("Uploaded"), "C")))
+            For Each row As DataRow In result.Rows
+                If IsDBNull(row("Uploaded")) Then row("Uploaded") = ""
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCashByFundGrp(ByVal FundGrpCode As String) As DsProCshFo.FoCshFundViewDataTable Implements IRadarCashService.GetCashByFundGrp
@@ -78,7 +162,8 @@ Namespace Services
         End Function
 
         Public Function GetCashProjection(ByVal Adtdate As Date, ByVal FundCode As String, ByVal CycleID As Integer) As DsProCshFo.sp_GenCashProjectionDataTable Implements IRadarCashService.GetCashProjection
-            Return Filtered(New DsProCshFo.sp_GenCashProjectionDataTable, "qFundCode", FundCode)
+            ' The fund's (or every fund's, "%%") flows settling on the date sent.
+            Return FilteredBetween(New DsProCshFo.sp_GenCashProjectionDataTable, "SetDate", Adtdate, Adtdate, "qFundCode", FundCode)
         End Function
 
         Public Function GetCashProjectionSummary(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummary

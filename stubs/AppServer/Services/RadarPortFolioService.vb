@@ -647,7 +647,25 @@ Namespace Services
         End Sub
 
         Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
-            Return True
+            ' Each record is "event id,amount,0,bank account,CSH": the maturing placement of that event is
+            ' settled, so the maturity listings show it settled (SettFlag 1). False when no record names
+            ' a placement still to settle.
+            Dim settled As Boolean = False
+            For Each record As String In If(arrHdr, New String() {}).Where(Function(r) Not String.IsNullOrEmpty(r))
+                Dim sEventID As String = record.Split(","c)(0)
+                For Each listing As String In {"BoCshPositionMstHst", "pBoCshDownloadOmnibusMaturity"}
+                    Dim store As DataTable = Table(listing)
+                    If Not store.Columns.Contains("SettFlag") Then Continue For
+                    SyncLock store
+                        For Each row As DataRow In store.Select().Where(Function(r) Matches(r, {"qEventTrxID", sEventID}) AndAlso Text(r("SettFlag")) <> "1")
+                            row("SettFlag") = ToType(1, store.Columns("SettFlag").DataType)
+                            settled = True
+                        Next
+                        store.AcceptChanges()
+                    End SyncLock
+                Next
+            Next
+            Return settled
         End Function
 
         Public Function UpdateSettleTranByDate(ByVal DT As DsProGenBo.BoAAASettlementTrnDataTable) As Boolean Implements IRadarPortFolioService.UpdateSettleTranByDate

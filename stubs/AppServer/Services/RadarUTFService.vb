@@ -59,7 +59,7 @@ Namespace Services
         End Function
 
         Public Function GetaaUTFAttributeCodeSdfByAttributeCode(ByVal AttriCode As String) As DsProUTFFo.aaUTFAttributeCodeSdfDataTable Implements IRadarUTFService.GetaaUTFAttributeCodeSdfByAttributeCode
-            Return Filtered(New DsProUTFFo.aaUTFAttributeCodeSdfDataTable)
+            Return Filtered(New DsProUTFFo.aaUTFAttributeCodeSdfDataTable, "AttributeCode", AttriCode)
         End Function
 
         Public Function GetaaUTFAttributeSdfByAttributeCodeNAttribute(ByVal AttributeCode As String, ByVal Attribute As String) As DsProUTFFo.aaUTFAttributeSdfDataTable Implements IRadarUTFService.GetaaUTFAttributeSdfByAttributeCodeNAttribute

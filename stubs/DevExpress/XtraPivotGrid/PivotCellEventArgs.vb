@@ -17,7 +17,8 @@ Namespace DevExpress.XtraPivotGrid
         Public ReadOnly Property Value As Object
 
         Public Function GetFieldValue(field As PivotGridField) As Object
-            Return m_Pivot.GetFieldValue(field, RowIndex)
+            ' A column field's value is read at the cell's column, a row field's at its row.
+            Return m_Pivot.GetFieldValue(field, If(field IsNot Nothing AndAlso field.Area = PivotArea.ColumnArea, ColumnIndex, RowIndex))
         End Function
     End Class
 End Namespace

@@ -83,7 +83,10 @@ Namespace DevExpress.XtraPivotGrid
                     While result.Columns.Contains(caption)
                         caption &= " "
                     End While
-                    result.Columns.Add(caption, GetType(Decimal)).ExtendedProperties("Field") = dataFields(d)
+                    Dim column As DataColumn = result.Columns.Add(caption, GetType(Decimal))
+                    column.ExtendedProperties("Field") = dataFields(d)
+                    ' The column fields' values the column stands for (none for the grand total).
+                    column.ExtendedProperties("Values") = If(ck = ChrW(3), New Object(colFields.Count - 1) {}, colMap(ck))
                 Next
             Next
             ' A column field with a running total: a cell sums its row's values over the columns up to it.

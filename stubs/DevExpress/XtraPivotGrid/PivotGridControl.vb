@@ -129,12 +129,15 @@ Namespace DevExpress.XtraPivotGrid
             Next
         End Sub
 
-        ''' <summary>The value of a row or column field at a row (or column) of the result.</summary>
+        ''' <summary>The value of a row field at a row, or of a column field at a column of the data cells.</summary>
         Public Function GetFieldValue(field As PivotGridField, index As Integer) As Object
             Dim rowFields = PivotData.FieldsIn(Me, PivotArea.RowArea)
             Dim i As Integer = rowFields.IndexOf(field)
             If i >= 0 AndAlso index >= 0 AndAlso index < m_RowKeys.Count Then Return m_RowKeys(index)(i)
-            Return Nothing
+            i = PivotData.FieldsIn(Me, PivotArea.ColumnArea).IndexOf(field)
+            If i < 0 OrElse index < 0 OrElse rowFields.Count + index >= m_Result.Columns.Count Then Return Nothing
+            Dim values As Object() = TryCast(m_Result.Columns(rowFields.Count + index).ExtendedProperties("Values"), Object())
+            Return If(values Is Nothing OrElse i >= values.Length, Nothing, values(i))
         End Function
 
         Public Function GetCellValue(columnIndex As Integer, rowIndex As Integer) As Object
