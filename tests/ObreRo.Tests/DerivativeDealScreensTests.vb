@@ -225,14 +225,6 @@ Public Class DerivativeDealScreensTests
         Assert.Equal({"DDSF1:600:-612", "DDSF2:400:-408"}, sent.Select(Function(r) CStr(r("qFundCode")) & ":" & CDbl(r("UnitFaceValue")) & ":" & CDbl(r("SCGrossProceed"))).OrderBy(Function(x) x).ToArray())
         Assert.Equal("", CStr(stockAfter))
     End Sub
-    ''' <summary>Opens a look-up's list with its Ellipsis button (which loads it) and picks the value.</summary>
-    Private Shared Sub PickFromList(ByVal root As Control, ByVal name As String, ByVal value As Object)
-        Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
-        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
-        combo.ClosePopup()
-        combo.EditValue = value
-    End Sub
-
     ' PORTFOLIO > Multi Purpose Corporate Exercise: Search without a stock lists nothing; with it each
     ' fund's holding is listed; a cost ratio of 0.4 on cost and new units of 1 for 4 held give each
     ' fund's cost moved, proceeds and new totals; Save posts them to the output stock, one a fund.

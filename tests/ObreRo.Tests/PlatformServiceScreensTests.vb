@@ -23,10 +23,6 @@ Public Class PlatformServiceScreensTests
             End Function).ToArray()
     End Function
 
-    Private Shared Function Listed(ByVal grid As GridControl, ByVal column As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
-    End Function
-
     Private Shared Function AllNodes(ByVal nodes As TreeListNodes) As IEnumerable(Of TreeListNode)
         Return nodes.Cast(Of TreeListNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
     End Function
@@ -64,7 +60,7 @@ Public Class PlatformServiceScreensTests
                                                                        newRoleMessages = Messages.ToArray()
                                                                    End Sub)
                                             grid._ToolBar.Items("BtnNew1").PerformClick()
-                                            Dim roles As List(Of String) = Listed(grid._Grid, "qRoleID")
+                                            Dim roles As List(Of String) = ListedIn(grid._Grid, "qRoleID")
                                             Assert.Contains(role, roles)
                                             grid._GridView.FocusedRowHandle = roles.IndexOf(role)
                                             WhenShown(Of FormRole)(Sub(frm)
@@ -96,10 +92,10 @@ Public Class PlatformServiceScreensTests
         Dim after As List(Of String) = Nothing
         OpenTab(oUC, "Role Management", Sub()
                                             Dim grid As GridUC = Find(Of GridUC)(oUC, "GridUC1")
-                                            grid._GridView.FocusedRowHandle = Listed(grid._Grid, "qRoleID").IndexOf(role)
+                                            grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qRoleID").IndexOf(role)
                                             Answers.Enqueue(DialogResult.Yes)
                                             grid._ToolBar.Items("ToolStripButton4").PerformClick()
-                                            after = Listed(grid._Grid, "qRoleID")
+                                            after = ListedIn(grid._Grid, "qRoleID")
                                         End Sub)
         Assert.Contains(MYLanguage.Str_DeleteRequest & role & "?", Messages)
         Assert.DoesNotContain(role, after)

@@ -127,14 +127,6 @@ Public Class ScreensOfPiece5Tests
         Assert.Empty(Messages)
     End Sub
 
-    ''' <summary>Opens a look-up's list with its Ellipsis button (which loads it) and picks the value.</summary>
-    Private Shared Sub PickFromList(ByVal root As Control, ByVal name As String, ByVal value As Object)
-        Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
-        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
-        combo.ClosePopup()
-        combo.EditValue = value
-    End Sub
-
     ''' <summary>Types the units and leaves the field.</summary>
     Private Shared Sub EnterUnits(ByVal frm As Control, ByVal units As String)
         Dim unit = Find(Of DevExpress.XtraEditors.TextEdit)(frm, "txtUnit")

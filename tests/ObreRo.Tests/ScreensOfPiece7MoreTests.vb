@@ -127,14 +127,6 @@ Public Class ScreensOfPiece7MoreTests
         Assert.Equal(0, billings(agent & "T2"))
     End Sub
 
-    ''' <summary>Loads a look-up's list with its Plus button and picks the value.</summary>
-    Private Shared Sub PickWithPlus(ByVal root As Control, ByVal name As String, ByVal value As Object)
-        Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
-        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus))
-        combo.ClosePopup()
-        combo.EditValue = value
-    End Sub
-
     ' SBL > Billing Transaction, New and drill-down: a billing saved without the position it bills
     ' is not recorded; with it, it is listed for the agent, and double-clicked it drills into the
     ' agent's daily lending fees of the billed month with the agent's fee (amount x rank) and the total.
@@ -146,14 +138,14 @@ Public Class ScreensOfPiece7MoreTests
         OpenTab(_uc, "Billing Transaction Event", Sub()
                                                       WhenShown(Of ObreRo.FormSBLBillingTrans)(Sub(f)
                                                                                                    Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtTradeDate").DateTime = New Date(2026, 10, 30)
-                                                                                                   PickWithPlus(f, "cmbFundCode", "FUND04")
-                                                                                                   PickWithPlus(f, "cmbStockCode", "4707")
-                                                                                                   PickWithPlus(f, "cmbCP", "CLA02")
+                                                                                                   PickFromList(f, "cmbFundCode", "FUND04", DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
+                                                                                                   PickFromList(f, "cmbStockCode", "4707", DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
+                                                                                                   PickFromList(f, "cmbCP", "CLA02", DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
                                                                                                    Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtBillingAmount").Text = "37.50"
                                                                                                    Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtRemarks").Text = "October lending fee"
                                                                                                    Press(f, "btnSave")
                                                                                                    storedWithoutMaster = AppServer.Store.Table("v_BoAAAPositionTrnXtra").Select("qCPCode = 'CLA02'").Length
-                                                                                                   PickWithPlus(f, "cmbMasterID", "SBLM10-01")
+                                                                                                   PickFromList(f, "cmbMasterID", "SBLM10-01", DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
                                                                                                    Answers.Enqueue(DialogResult.Yes)
                                                                                                    Answers.Enqueue(DialogResult.OK)
                                                                                                    Press(f, "btnSave")

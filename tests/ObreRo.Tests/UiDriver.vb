@@ -215,4 +215,12 @@ Public Module UiDriver
     Public Function ListedIn(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
     End Function
+
+    ''' <summary>Loads a look-up's list with its button (Ellipsis unless told) and picks the value.</summary>
+    Public Sub PickFromList(ByVal root As Control, ByVal name As String, ByVal value As Object, Optional ByVal kind As DevExpress.XtraEditors.Controls.ButtonPredefines = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis)
+        Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
+        combo.PerformClick(combo.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = kind))
+        combo.ClosePopup()
+        combo.EditValue = value
+    End Sub
 End Module
