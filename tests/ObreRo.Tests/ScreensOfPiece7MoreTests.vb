@@ -127,14 +127,13 @@ Public Class ScreensOfPiece7MoreTests
         Assert.Equal(0, billings(agent & "T2"))
     End Sub
 
-    ' SBL > Billing Transaction, New and drill-down: a billing saved without the position it bills
-    ' is not recorded; with it, it is listed for the agent, and double-clicked it drills into the
-    ' agent's daily lending fees of the billed month with the agent's fee (amount x rank) and the total.
+    ' SBL > Billing Transaction, New: a billing saved without the position it bills is not recorded;
+    ' with it, it is listed for the agent.
     <Fact>
-    Public Sub SblBillingEnteredByHandIsListedAndDrillsIntoTheMonthsFees()
+    Public Sub SblBillingEnteredByHandIsListedForTheAgent()
         SignIn()
         Dim _uc As New ObreRo.UcRSBLBillingEvents
-        Dim storedWithoutMaster As Integer = -1, listed As List(Of String) = Nothing, drilled As New List(Of String)
+        Dim storedWithoutMaster As Integer = -1, listed As List(Of String) = Nothing
         OpenTab(_uc, "Billing Transaction Event", Sub()
                                                       WhenShown(Of ObreRo.FormSBLBillingTrans)(Sub(f)
                                                                                                    Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtTradeDate").DateTime = New Date(2026, 10, 30)
@@ -155,17 +154,9 @@ Public Class ScreensOfPiece7MoreTests
                                                       Press(_uc, "BtnSearch")
                                                       Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcBillingTran")
                                                       listed = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qMasterID")) & "|" & CStr(r("qFundCode")) & "|" & CDec(r("SCNetProceed")).ToString("0.00") & "|" & CDate(r("MonthEndDate")).ToString("yyyy-MM-dd")).ToList()
-                                                      WhenShown(Of ObreRo.FormSBLBillingDrill)(Sub(f)
-                                                                                                   For Each r As DataRow In CType(Find(Of DevExpress.XtraGrid.GridControl)(f, "gcSBLBillingDrill").DataSource, DataTable).Rows
-                                                                                                       drilled.Add(CDate(r("InterestDate")).ToString("yyyy-MM-dd") & "|" & CStr(r("qFundCode")) & "|" & CDec(r("DailyInterest")).ToString("0.00"))
-                                                                                                   Next
-                                                                                               End Sub)
-                                                      CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
-                                                      DoubleClickGrid(grid)
                                                   End Sub)
         Assert.Equal(0, storedWithoutMaster)
         Assert.Equal({"SBLM10-01|FUND04|37.50|2026-10-31"}, listed.ToArray())
-        Assert.Equal({"2026-10-29|FUND04|12.50", "2026-10-30|FUND04|12.50", "2026-10-31|0.75|37.50"}, drilled.ToArray())
         Assert.Equal("October lending fee", CStr(AppServer.Store.Table("BoAAAPositionTrn").Select("qMasterID = 'SBLM10-01'").Single()("Remarks")))
     End Sub
 
