@@ -90,6 +90,10 @@ Public Class NoSyncContextBindingElement
         End Function
 
         Public Function Request(message As Message, timeout As TimeSpan) As Message Implements IRequestChannel.Request
+            ' As the process ends, Mono stops its background threads by aborting them (the framework ends
+            ' them silently); a call that a worker's error handling then makes never gets its answer, and
+            ' the process never ends: a thread being stopped makes no call.
+            If (Thread.CurrentThread.ThreadState And ThreadState.AbortRequested) <> 0 Then Throw New CommunicationException("The thread is being stopped.")
             Dim caller As SynchronizationContext = SynchronizationContext.Current
             SynchronizationContext.SetSynchronizationContext(Nothing)
             Try

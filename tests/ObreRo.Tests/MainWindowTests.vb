@@ -70,6 +70,66 @@ Public Class MainWindowTests
         Assert.Equal("RadarPortFolioHome", homeTab)
     End Sub
 
+    ' The user menu and Help carry no caption and a blank image, yet stand framed on the ribbon's strip,
+    ' and the caption-bar items Server and Last Login stay on it too (the strip wraps); Last Login is
+    ' the time of the sign-in before this one.
+    <Fact>
+    Public Sub TheUserMenuHelpAndLastLoginStandOnTheRibbonStrip()
+        Dim main = StartMainWindow()
+        Dim strip As MenuStrip = Nothing
+        Dim items As New Dictionary(Of String, ToolStripItem)
+        Dim placed As New List(Of String)
+        RunMainWindow(main, Sub()
+                                strip = main.RibbonControl.Controls.OfType(Of MenuStrip)().Single()
+                                For Each name In {"BSTUserMenu", "BSTHelp", "BSTServer", "BSTLastLogin"}
+                                    Dim item = strip.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Name = name)
+                                    items(name) = item
+                                    If item.Visible AndAlso item.Width >= 16 AndAlso item.Bounds.Right <= strip.Width AndAlso item.Bounds.Bottom <= main.RibbonControl.Height Then placed.Add(name)
+                                Next
+                            End Sub)
+        Assert.Equal({"BSTUserMenu", "BSTHelp", "BSTServer", "BSTLastLogin"}, placed)
+        For Each name In {"BSTUserMenu", "BSTHelp"}
+            Dim glyph = CType(items(name).Image, System.Drawing.Bitmap)
+            Assert.NotEqual(glyph.GetPixel(0, 0).ToArgb(), glyph.GetPixel(glyph.Width \ 2, glyph.Height \ 2).ToArgb())
+        Next
+        Assert.NotNull(MenuItemOf(CType(items("BSTUserMenu"), ToolStripMenuItem).DropDownItems, "BtnChangePassword"))
+        Assert.NotNull(MenuItemOf(CType(items("BSTUserMenu"), ToolStripMenuItem).DropDownItems, "BtnLogOut"))
+        Dim logins = AppServer.Store.Table("_UserAuthenticationLog").Select("U_ID = 'admin' AND Event_Type = 'Login'", "Event_Time DESC")
+        Dim previous = CDate(logins(1)("Event_Time"))
+        Assert.Equal("Last Login: " & previous.ToShortDateString & " " & previous.ToLongTimeString, Caption(main, "BSTLastLogin"))
+    End Sub
+
+    ' As the program ends, Mono stops the home tab's dashboard worker in its sleep; its error handling
+    ' then makes no server call and shows nothing, so the worker, and the process, end.
+    <Fact>
+    Public Sub TheDashboardWorkerStoppedAsTheProgramEndsEndsQuietly()
+        SignIn()
+        Dim home As New UcRPMain
+        Dim doWork = GetType(UcRPMain).GetMethod("BgWDashBoard_DoWork", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim worker As New Threading.Thread(Sub()
+                                                Try
+                                                    doWork.Invoke(home, New Object() {Nothing, Nothing})
+                                                Catch ex As Exception
+                                                End Try
+                                            End Sub) With {.IsBackground = True}
+        Dim handle = home.Handle
+        Messages.Clear()
+        worker.Start()
+        ' the window's thread answers the worker's refresh (Invoke), then the worker sleeps
+        Dim refreshed = Now.AddSeconds(10)
+        Do While Now < refreshed
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        worker.Abort()
+        Dim ended = Now.AddSeconds(30)
+        Do Until worker.Join(50) OrElse Now > ended
+            Application.DoEvents()
+        Loop
+        Assert.False(worker.IsAlive, String.Join(" | ", Messages))
+        Assert.DoesNotContain(Messages, Function(m) m.Contains("abort"))
+    End Sub
+
     <Fact>
     Public Sub TheWarningMessageShowsTheCompanysTitleAndContent()
         Dim main = StartMainWindow()

@@ -48,7 +48,7 @@ Namespace DevExpress.XtraBars
 
         Friend Function CreateMenuItem(link As BarItemLink, Optional onRightClick As Action(Of BarItemLink) = Nothing) As ToolStripItem
             Dim item As BarItem = link.Item
-            Dim mi As New ToolStripMenuItem(item.Caption, item.ImageOptions.Image)
+            Dim mi As New ToolStripMenuItem(item.Caption, If(item.Caption = "" AndAlso Not TypeOf item Is BarStaticItem, FramedGlyph(item.ImageOptions.Image), item.ImageOptions.Image))
             mi.Name = item.Name
             mi.Enabled = item.Enabled
             mi.Tag = link
@@ -68,6 +68,16 @@ Namespace DevExpress.XtraBars
             End If
             item.StripItems.Add(mi)
             Return mi
+        End Function
+
+        ' An item with no caption (but a static one, whose caption comes later) shows its glyph in a frame, so that it can be seen even where the glyph is blank.
+        Friend Function FramedGlyph(glyph As System.Drawing.Image) As System.Drawing.Image
+            Dim framed As New System.Drawing.Bitmap(If(glyph Is Nothing, 16, glyph.Width), If(glyph Is Nothing, 16, glyph.Height))
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(framed)
+                If glyph IsNot Nothing Then g.DrawImage(glyph, 0, 0, framed.Width, framed.Height)
+                g.DrawRectangle(System.Drawing.SystemPens.ControlDarkDark, 0, 0, framed.Width - 1, framed.Height - 1)
+            End Using
+            Return framed
         End Function
 
         ' A tool strip (bar or status bar) shows static items as labels and the rest as buttons.

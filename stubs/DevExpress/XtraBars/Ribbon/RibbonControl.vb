@@ -1,5 +1,6 @@
 ' Stand-in for the DevExpress WinForms suite: DevExpress.XtraBars.Ribbon.RibbonControl, shown as a menu strip:
-' one menu per visible page, each group's caption followed by its items, sub-menus for sub items.
+' one menu per visible page, each group's caption followed by its items, sub-menus for sub items; the
+' page-header and caption-bar items follow the pages, the strip wrapping onto a further line where they don't fit.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -17,6 +18,7 @@ Namespace DevExpress.XtraBars.Ribbon
             ExpandCollapseItem = New BarButtonItem() With {.Visibility = BarItemVisibility.Never}
             m_Strip.Dock = DockStyle.Fill
             m_Strip.GripStyle = ToolStripGripStyle.Hidden
+            m_Strip.LayoutStyle = ToolStripLayoutStyle.Flow
             AddHandler m_Strip.MouseUp, AddressOf Strip_MouseUp
             Controls.Add(m_Strip)
             Dock = DockStyle.Top
@@ -63,12 +65,8 @@ Namespace DevExpress.XtraBars.Ribbon
             Next
             AddHeaderLinks(m_Strip.Items, PageHeaderItemLinks, AddressOf OnItemRightClick)
             AddToolLinks(m_Strip.Items, CaptionBarItemLinks)
-            ' The header and caption-bar items stand at the right end of the strip.
-            For Each ti As ToolStripItem In m_Strip.Items
-                If TypeOf ti.Tag Is BarItemLink Then ti.Alignment = ToolStripItemAlignment.Right
-            Next
             If StatusBar IsNot Nothing Then StatusBar.RefreshItems()
-            Height = m_Strip.PreferredSize.Height
+            Height = StripHeight(Width)
         End Sub
 
         ' A page's menu holds, per visible group, the group's caption and then its shown items.
@@ -115,7 +113,12 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
-            MyBase.SetBoundsCore(x, y, width, m_Strip.PreferredSize.Height, specified)
+            MyBase.SetBoundsCore(x, y, width, StripHeight(width), specified)
         End Sub
+
+        ' The strip's height at a width: one line, or more where its items wrap.
+        Private Function StripHeight(width As Integer) As Integer
+            Return m_Strip.GetPreferredSize(New Size(Math.Max(width, 1), 0)).Height
+        End Function
     End Class
 End Namespace
