@@ -36,11 +36,28 @@ Namespace Services
         End Function
 
         Public Function GetDynamicData(Optional ByVal sql As String = "") As dsSDFSystem.sp_DynamicSQLDataTable Implements IUtilityService.GetDynamicData
-            Return New dsSDFSystem.sp_DynamicSQLDataTable
+            ' The rows of the statement, run in the SQL engine over the store's tables.
+            Dim result As DataSet = SqlEngine.Run(sql)
+            Return Filled(New dsSDFSystem.sp_DynamicSQLDataTable, If(result.Tables.Count > 0, result.Tables(0), Nothing))
         End Function
 
         Public Function GetColList(ByVal tableName As String) As dsSDFSystem.sp_DynamicSQLDataTable Implements IUtilityService.GetColList
-            Return New dsSDFSystem.sp_DynamicSQLDataTable
+            ' The table's columns, one row each, as sp_columns lists them.
+            Return Filled(New dsSDFSystem.sp_DynamicSQLDataTable, SqlEngine.Columns(tableName))
+        End Function
+
+        ''' <summary>The result table holding the columns and rows of the table given.</summary>
+        Private Shared Function Filled(ByVal result As dsSDFSystem.sp_DynamicSQLDataTable, ByVal rows As DataTable) As dsSDFSystem.sp_DynamicSQLDataTable
+            If rows Is Nothing Then Return result
+            For Each column As DataColumn In rows.Columns
+                result.Columns.Add(column.ColumnName, column.DataType)
+            Next
+            result.BeginLoadData()
+            For Each row As DataRow In rows.Rows
+                result.LoadDataRow(row.ItemArray, True)
+            Next
+            result.EndLoadData()
+            Return result
         End Function
 
         Public Function GetBoBizDate(Optional ByVal cycle As Integer = 0, Optional ByVal offset As Integer = 0) As Date Implements IUtilityService.GetBoBizDate
