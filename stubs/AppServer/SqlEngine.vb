@@ -697,6 +697,8 @@ Public Module SqlEngine
                 If added AndAlso IsDBNull(value.Value) Then Continue For
                 If Not stored.Columns.Contains(value.Key) Then stored.Columns.Add(value.Key, If(stored.Rows.Count = 0, If(ClrType(kinds(value.Key)), GetType(String)), GetType(String)))
                 Dim typed As Object = FromSqlite(value.Value, kinds(value.Key))
+                ' (a date in a text column goes back in the store's own form)
+                If TypeOf typed Is String AndAlso s_DateText.IsMatch(CStr(typed)) Then typed = FromSqlite(typed, "DATETEXT")
                 target(value.Key) = If(stored.Columns(value.Key).DataType Is GetType(String), If(CObj(Store.Text(typed)), DBNull.Value), Store.ToType(typed, stored.Columns(value.Key).DataType))
             Next
             If added Then stored.Rows.Add(target)
@@ -714,14 +716,15 @@ Public Module SqlEngine
         If value Is Nothing OrElse IsDBNull(value) Then Return DBNull.Value
         If TypeOf value Is Byte() Then Return value
         Dim text As String = Store.Text(value)
-        If kind = "VARTEXT" Then Return text
+        Dim day As Date
+        ' A date the store keeps in a text column (2026-12-14T00:00:00) is written as the engine keeps dates.
+        If kind = "VARTEXT" Then Return If(Regex.IsMatch(text, "^\d{4}-\d{2}-\d{2}T\d{2}:\d{2}:\d{2}(\.\d+)?$") AndAlso ParseDate(text, day), DateText(day), text)
         If text.Trim() = "" Then Return DBNull.Value
         Select Case kind
             Case "BOOLINT"
                 If Regex.IsMatch(text, "^\s*(true|1|y)\s*$", RegexOptions.IgnoreCase) Then Return 1L
                 If Regex.IsMatch(text, "^\s*(false|0|n)\s*$", RegexOptions.IgnoreCase) Then Return 0L
             Case "DATETEXT"
-                Dim day As Date
                 If TypeOf value Is Date Then Return DateText(CDate(value))
                 If ParseDate(text, day) Then Return DateText(day)
             Case "BLOBDATA"

@@ -118,11 +118,11 @@ Public Module UiDriver
     End Sub
 
     ''' <summary>Runs the step once on the first shown window of type T (a dialog the screen opens with
-    ''' ShowDialog), then closes it if the step left it open.</summary>
-    Public Sub WhenShown(Of T As Form)(ByVal stepOnForm As Action(Of T))
+    ''' ShowDialog; of those, the first that isIt accepts when given), then closes it if the step left it open.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal stepOnForm As Action(Of T), Optional ByVal isIt As Func(Of T, Boolean) = Nothing)
         Dim watch As New Timer With {.Interval = 100}
         AddHandler watch.Tick, Sub()
-                                   Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                   Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (isIt Is Nothing OrElse isIt(f)))
                                    If shown Is Nothing Then Return
                                    watch.Stop()
                                    Try

@@ -22,7 +22,7 @@ Namespace RS_SDFGeneral
         <OperationContract()>
         Function GetaaAAAGeneralStaticHstbyTableNamenFieldName(ByVal qTable As String, ByVal qcolumn As String) As dsSDFGeneral.aaAAAGeneralStaticHstDataTable
         <OperationContract()>
-        Function GetaaAAAGeneralStaticSdfbyqTable(ByVal AW_TableName As Integer) As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable
+        Function GetaaAAAGeneralStaticSdfbyqTable(ByVal AW_TableName As String) As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable
         <OperationContract()>
         Function GetaaAAAGeneralStaticSdfData() As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable
         <OperationContract()>

@@ -44,7 +44,7 @@ Namespace RS_SDFGeneral
             Return Channel.GetaaAAAGeneralStaticHstbyTableNamenFieldName(qTable, qcolumn)
         End Function
 
-        Public Function GetaaAAAGeneralStaticSdfbyqTable(ByVal AW_TableName As Integer) As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable Implements ISDFGeneralService.GetaaAAAGeneralStaticSdfbyqTable
+        Public Function GetaaAAAGeneralStaticSdfbyqTable(ByVal AW_TableName As String) As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable Implements ISDFGeneralService.GetaaAAAGeneralStaticSdfbyqTable
             Return Channel.GetaaAAAGeneralStaticSdfbyqTable(AW_TableName)
         End Function
 

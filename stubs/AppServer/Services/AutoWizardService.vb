@@ -7,15 +7,16 @@ Namespace Services
         Implements IAutoWizardService
 
         Public Function GetAutoWizardByID(ByVal v_sAutoWizardID As String) As dsClAutoWizard._AutoWizardDataTable Implements IAutoWizardService.GetAutoWizardByID
-            Return Rows(New dsClAutoWizard._AutoWizardDataTable)
+            Return Rows(New dsClAutoWizard._AutoWizardDataTable, "AW_ID", v_sAutoWizardID)
         End Function
 
         Public Function GetFieldByAutoWizardID(ByVal v_sAutoWizardID As String) As dsClAutoWizard._AutoWizardFieldDataTable Implements IAutoWizardService.GetFieldByAutoWizardID
-            Return Rows(New dsClAutoWizard._AutoWizardFieldDataTable)
+            ' The wizard's fields with every column the store keeps for them (group, kind, look-up, access flags).
+            Return ListRows(New dsClAutoWizard._AutoWizardFieldDataTable, "AWF_AW_ID", v_sAutoWizardID)
         End Function
 
         Public Function GetGroups(ByVal aw_id As String) As dsClAutoWizard._AutoWizardGroupDataTable Implements IAutoWizardService.GetGroups
-            Return Rows(New dsClAutoWizard._AutoWizardGroupDataTable)
+            Return Rows(New dsClAutoWizard._AutoWizardGroupDataTable, "AWG_AW_ID", aw_id)
         End Function
 
         Public Function GetOptionByFieldID(ByVal p1 As Integer) As dsClAutoWizard._AutoWizardOptionDataTable Implements IAutoWizardService.GetOptionByFieldID

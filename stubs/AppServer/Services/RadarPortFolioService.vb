@@ -126,7 +126,7 @@ Namespace Services
         End Function
 
         Public Function GetaaAAAEnquirySdfByID(ByVal Item As String) As dsSDFGeneral.aaAAAEnquirySdfDataTable Implements IRadarPortFolioService.GetaaAAAEnquirySdfByID
-            Return ListRows(New dsSDFGeneral.aaAAAEnquirySdfDataTable)
+            Return ListRows(New dsSDFGeneral.aaAAAEnquirySdfDataTable, "qEnquiryID", Item)
         End Function
 
         Public Function GetaaAAASqlEnqSdfByID(ByVal TemplateID As String) As dsSDFGeneral.aaAAASqlEnqSdfDataTable Implements IRadarPortFolioService.GetaaAAASqlEnqSdfByID

@@ -37,8 +37,9 @@ Namespace Services
             Return Filtered(New dsSDFGeneral.aaAAAGeneralStaticHstDataTable, "qTable", qTable)
         End Function
 
-        Public Function GetaaAAAGeneralStaticSdfbyqTable(ByVal AW_TableName As Integer) As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable Implements ISDFGeneralService.GetaaAAAGeneralStaticSdfbyqTable
-            Return Filtered(New dsSDFGeneral.aaAAAGeneralStaticSdfDataTable)
+        Public Function GetaaAAAGeneralStaticSdfbyqTable(ByVal AW_TableName As String) As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable Implements ISDFGeneralService.GetaaAAAGeneralStaticSdfbyqTable
+            ' The columns of that table whose changes are kept as history.
+            Return Filtered(New dsSDFGeneral.aaAAAGeneralStaticSdfDataTable, "qTable", AW_TableName)
         End Function
 
         Public Function GetaaAAAGeneralStaticSdfData() As dsSDFGeneral.aaAAAGeneralStaticSdfDataTable Implements ISDFGeneralService.GetaaAAAGeneralStaticSdfData

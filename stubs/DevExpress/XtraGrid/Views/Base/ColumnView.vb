@@ -837,6 +837,26 @@ Namespace DevExpress.XtraGrid.Views.Base
             SyncRows()
         End Sub
 
+        ''' <summary>
+        ''' The filter editor: a window (FilterEditorCreated raised with its filter control first) in
+        ''' which the filter is typed as criteria ([Column] = 'value' ...); OK makes it the view's filter.
+        ''' </summary>
+        Protected Sub EditFilter()
+            Dim args As New FilterControlEventArgs(New DevExpress.XtraEditors.FilterControl With {.Name = "filterControl", .Dock = DockStyle.Fill})
+            RaiseEvent FilterEditorCreated(Me, args)
+            If Not args.ShowFilterEditor Then Return
+            Using window As New Form With {.Name = "FilterEditor", .Text = "Filter Editor", .ClientSize = New System.Drawing.Size(420, 90), .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent, .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
+                Dim criteria As New TextBox With {.Name = "txtFilter", .Text = ActiveFilterString, .Dock = DockStyle.Top}
+                Dim okButton As New Button With {.Name = "btnOK", .Text = "OK", .DialogResult = DialogResult.OK, .Location = New System.Drawing.Point(250, 55)}
+                Dim cancelButton As New Button With {.Name = "btnCancel", .Text = "Cancel", .DialogResult = DialogResult.Cancel, .Location = New System.Drawing.Point(335, 55)}
+                args.FilterControl.Controls.Add(criteria)
+                window.Controls.AddRange({okButton, cancelButton, args.FilterControl})
+                window.AcceptButton = okButton
+                window.CancelButton = cancelButton
+                If window.ShowDialog() = DialogResult.OK Then ActiveFilterString = criteria.Text.Trim()
+            End Using
+        End Sub
+
         Private Sub ApplySortAndFilter()
             Dim dv As DataView = DataView
             If dv Is Nothing Then Return

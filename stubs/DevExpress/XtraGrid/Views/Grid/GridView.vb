@@ -92,6 +92,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         Public Sub ShowFilterEditor(defaultColumn As GridColumn)
+            EditFilter()
         End Sub
 
         Public Sub UpdateSummary()
