@@ -205,8 +205,38 @@ Public Module SqlEngine
         Next
     End Sub
 
+    ''' <summary>A field of a SELECT list written "Name = expression" becomes "expression AS [Name]".</summary>
+    Private Sub NamedFields(ByVal tokens As List(Of String))
+        For s As Integer = tokens.Count - 1 To 0 Step -1
+            If Not tokens(s).Equals("SELECT", StringComparison.OrdinalIgnoreCase) Then Continue For
+            ' the starts of the list's fields, and where the list ends
+            Dim starts As New List(Of Integer)
+            Dim depth As Integer = 0, [end] As Integer = tokens.Count
+            Dim first As Integer = NextCode(tokens, s)
+            If first >= 0 Then starts.Add(first)
+            For j As Integer = s + 1 To tokens.Count - 1
+                If tokens(j) = "(" Then depth += 1
+                If tokens(j) = ")" Then depth -= 1
+                If depth < 0 OrElse (depth = 0 AndAlso ({"FROM", "INTO", "WHERE", "UNION", "ORDER", "GROUP"}.Contains(tokens(j), StringComparer.OrdinalIgnoreCase) OrElse tokens(j) = ";")) Then
+                    [end] = j
+                    Exit For
+                End If
+                If depth = 0 AndAlso tokens(j) = "," AndAlso NextCode(tokens, j) >= 0 Then starts.Add(NextCode(tokens, j))
+            Next
+            For k As Integer = starts.Count - 1 To 0 Step -1
+                Dim name As String = NameOf_(tokens(starts(k)))
+                Dim equals As Integer = NextCode(tokens, starts(k))
+                If name Is Nothing OrElse (IsWord(tokens(starts(k))) AndAlso s_Keywords.Contains(name)) OrElse equals < 0 OrElse tokens(equals) <> "=" Then Continue For
+                Dim fieldEnd As Integer = If(k + 1 < starts.Count, PrevCode(tokens, starts(k + 1)), [end])
+                tokens.Insert(fieldEnd, " AS [" & name & "] ")
+                Blank(tokens, starts(k), equals)
+            Next
+        Next
+    End Sub
+
     ''' <summary>Maps the T-SQL forms to SQLite's (see the module's summary); textColumns are the columns that + joins as text.</summary>
     Private Sub Mapped(ByVal tokens As List(Of String), ByVal textColumns As HashSet(Of String))
+        NamedFields(tokens)
         For i As Integer = tokens.Count - 1 To 0 Step -1
             If Not IsWord(tokens(i)) Then Continue For
             Dim open As Integer = NextCode(tokens, i)
