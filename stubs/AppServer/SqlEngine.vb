@@ -185,7 +185,7 @@ Public Module SqlEngine
         Return tokens
     End Function
 
-    ''' <summary>Drops what SQLite need not read: dbo., table hints, SET NOCOUNT; the server's fund list functions read the fund table.</summary>
+    ''' <summary>Drops what SQLite need not read: dbo., table hints, SET NOCOUNT; the server's fund list functions read the fund table; LIMIT as a name is bracketed.</summary>
     Private Sub Plain(ByVal tokens As List(Of String))
         For i As Integer = 0 To tokens.Count - 1
             Dim name As String = NameOf_(tokens(i))
@@ -195,6 +195,9 @@ Public Module SqlEngine
             ElseIf tokens(i) = "(" AndAlso [next] >= 0 AndAlso {"NOLOCK", "READUNCOMMITTED", "ROWLOCK", "UPDLOCK"}.Contains(tokens([next]), StringComparer.OrdinalIgnoreCase) AndAlso NextCode(tokens, [next]) >= 0 AndAlso tokens(NextCode(tokens, [next])) = ")" Then
                 Dim withWord As Integer = PrevCode(tokens, i)
                 Blank(tokens, If(withWord >= 0 AndAlso tokens(withWord).Equals("WITH", StringComparison.OrdinalIgnoreCase), withWord, i), NextCode(tokens, [next]))
+            ElseIf IsWord(tokens(i)) AndAlso tokens(i).Equals("LIMIT", StringComparison.OrdinalIgnoreCase) Then
+                ' (a name to the server, a word of SQLite's own)
+                tokens(i) = "[" & tokens(i) & "]"
             ElseIf String.Equals(name, "SET", StringComparison.OrdinalIgnoreCase) AndAlso [next] >= 0 AndAlso tokens([next]).Equals("NOCOUNT", StringComparison.OrdinalIgnoreCase) Then
                 Blank(tokens, i, NextCode(tokens, [next]))
             ElseIf IsWord(tokens(i)) AndAlso [next] >= 0 AndAlso tokens([next]) = "(" AndAlso Regex.IsMatch(tokens(i), "^fn_GetFundListBy(Company|User)$", RegexOptions.IgnoreCase) Then
@@ -501,7 +504,8 @@ Public Module SqlEngine
     ''' <summary>
     ''' The SQLite type each column of a store table is copied as: the type the store or a typed table of
     ''' the service references declares, else the one all its stored values read as (true/false, a date,
-    ''' a number without leading zeros), else text.
+    ''' a number without leading zeros, kept as a real number so that a division keeps its fraction),
+    ''' else text.
     ''' </summary>
     Private Function Kinds(ByVal table As DataTable) As Dictionary(Of String, String)
         Dim typed As Dictionary(Of String, Type) = TypedColumns(table.TableName)
@@ -526,8 +530,9 @@ Public Module SqlEngine
                 result(column.ColumnName) = "BOOLINT"
             ElseIf values.All(Function(v) Regex.IsMatch(v, "^\d{4}-\d{2}-\d{2}([T ]\d{2}:\d{2}(:\d{2}(\.\d+)?)?)?(Z|[+-]\d{2}:\d{2})?$") AndAlso ParseDate(v, day)) Then
                 result(column.ColumnName) = "DATETEXT"
-            ElseIf values.All(Function(v) Regex.IsMatch(v, "^-?(0|[1-9]\d*)(\.\d+)?$")) Then
-                result(column.ColumnName) = "DECIMAL"
+            ElseIf values.All(Function(v) Regex.IsMatch(v, "^-?(0|[1-9]\d*)(\.\d+)?$")) AndAlso Not Regex.IsMatch(column.ColumnName, "^q[A-Z]") Then
+                ' (a code, qStockCode, stays text however it reads)
+                result(column.ColumnName) = "DECIMALREAL"
             Else
                 result(column.ColumnName) = "VARTEXT"
             End If
@@ -540,7 +545,7 @@ Public Module SqlEngine
         Select Case True
             Case type Is GetType(Boolean) : Return "BOOLINT"
             Case type Is GetType(Date) : Return "DATETEXT"
-            Case type Is GetType(Decimal) : Return "DECIMAL"
+            Case type Is GetType(Decimal) : Return "DECIMALREAL"
             Case type Is GetType(Double), type Is GetType(Single) : Return "FLOAT"
             Case type Is GetType(Integer) : Return "INT"
             Case type Is GetType(Long) : Return "BIGINT"
@@ -556,7 +561,7 @@ Public Module SqlEngine
         Select Case kind
             Case "BOOLINT" : Return GetType(Boolean)
             Case "DATETEXT" : Return GetType(Date)
-            Case "DECIMAL" : Return GetType(Decimal)
+            Case "DECIMALREAL" : Return GetType(Decimal)
             Case "FLOAT" : Return GetType(Double)
             Case "INT" : Return GetType(Integer)
             Case "BIGINT" : Return GetType(Long)
@@ -572,7 +577,7 @@ Public Module SqlEngine
         Select Case kind
             Case "BOOLINT" : Return "bit"
             Case "DATETEXT" : Return "datetime"
-            Case "DECIMAL" : Return "decimal"
+            Case "DECIMALREAL" : Return "decimal"
             Case "FLOAT" : Return "float"
             Case "INT" : Return "int"
             Case "BIGINT" : Return "bigint"
@@ -587,7 +592,7 @@ Public Module SqlEngine
         Select Case kind
             Case "BOOLINT", "TINYINT" : Return 1
             Case "DATETEXT" : Return 16
-            Case "DECIMAL" : Return 20
+            Case "DECIMALREAL" : Return 20
             Case "FLOAT", "BIGINT" : Return 8
             Case "INT" : Return 4
             Case "SMALLINT" : Return 2
@@ -783,7 +788,7 @@ Public Module SqlEngine
                 Case "DATETEXT"
                     Dim day As Date
                     If ParseDate(Store.Text(value), day) Then Return day
-                Case "DECIMAL"
+                Case "DECIMALREAL"
                     Return Convert.ToDecimal(value, CultureInfo.InvariantCulture)
                 Case "FLOAT"
                     Return Convert.ToDouble(value, CultureInfo.InvariantCulture)
@@ -836,7 +841,7 @@ Public Module SqlEngine
                 Select Case True
                     Case values.Length = 0 : kind = "VARTEXT"
                     Case values.All(Function(v) TypeOf v Is Long) : kind = If(values.All(Function(v) Math.Abs(CLng(v)) <= Integer.MaxValue), "INT", "BIGINT")
-                    Case values.All(Function(v) TypeOf v Is Long OrElse TypeOf v Is Double) : kind = "DECIMAL"
+                    Case values.All(Function(v) TypeOf v Is Long OrElse TypeOf v Is Double) : kind = "DECIMALREAL"
                     Case values.All(Function(v) TypeOf v Is String AndAlso s_DateText.IsMatch(CStr(v))) : kind = "DATETEXT"
                     Case values.All(Function(v) TypeOf v Is Byte()) : kind = "BLOBDATA"
                     Case Else : kind = "VARTEXT"
