@@ -13,7 +13,7 @@ Namespace Services
         ''' is a LIKE pattern on the code or the name ("%%" for all; a trailing "%" is implied).
         ''' v_sCriteria is the parent value where the code table has a ParamField (the country of
         ''' STATESDF), else a condition on the table's columns; a part of it the store can't evaluate
-        ''' (a sub-query, a GROUP BY) is left out. An unknown code answers no rows.
+        ''' (a sub-query, a GROUP BY or ORDER BY) is left out. An unknown code answers no rows.
         ''' </summary>
         Public Function QuickCMB(ByVal v_sTable As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sCol As String) As DataSet Implements IUtilityService.QuickCMB
             Dim DS As New DataSet("QuickCMB")
@@ -91,10 +91,10 @@ Namespace Services
 
         ''' <summary>
         ''' A caller's SQL condition in the form the store's Select takes: table prefixes ("B.") and a
-        ''' trailing GROUP BY go, an IN (SELECT ...) sub-query counts as true, and a leading AND goes.
+        ''' trailing GROUP BY or ORDER BY go, an IN (SELECT ...) sub-query counts as true, and a leading AND goes.
         ''' </summary>
         Private Shared Function StoreCriteria(ByVal v_sCriteria As String) As String
-            Dim sCriteria As String = Regex.Replace(v_sCriteria, "\s+group\s+by\s+.*$", "", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            Dim sCriteria As String = Regex.Replace(v_sCriteria, "\s+(group|order)\s+by\s+.*$", "", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             sCriteria = Regex.Replace(sCriteria, "[A-Za-z_0-9]+\s+IN\s*\(\s*SELECT\b.*?\)\s*(AS\s+\w+\s*)?\)", "1 = 1", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             sCriteria = Regex.Replace(sCriteria, "(?<![\w'])[A-Za-z]\.(?=[A-Za-z_])", "")
             sCriteria = Regex.Replace(sCriteria, "^\s*AND\s+", "", RegexOptions.IgnoreCase)
