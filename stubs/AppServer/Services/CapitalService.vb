@@ -37,6 +37,13 @@ Namespace Services
         End Function
 
         Public Sub GenWithdrawalFigure(ByVal Capital As DataTable, ByVal GlobalBatchNum As String) Implements ICapitalService.GenWithdrawalFigure
+            ' The fees of each withdrawal selected are generated as of its process date (the stock sold-off date), which the
+            ' batch then shows as its process date; the fee figures themselves follow the server's own fee rules and stay as stored.
+            If Capital Is Nothing OrElse Not Capital.Columns.Contains("Select") Then Return
+            For Each row As DataRow In Capital.Rows
+                If row.RowState = DataRowState.Deleted OrElse Not CBool(ToType(row("Select"), GetType(Boolean))) Then Continue For
+                If Store.Find("qTempTrnID", "TmpCYDATRAWithdrawalProcess", "qTempTrnID", Text(row("qTempTrnID"))) IsNot Nothing Then Upsert("TmpCYDATRAWithdrawalProcess", 1, "qTempTrnID", Text(row("qTempTrnID")), "GenFeeDate", row("ProcessDate"))
+            Next
         End Sub
 
         Public Function GetCYDATRAWithdrawalByBatchID(ByVal BatchNum As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchID

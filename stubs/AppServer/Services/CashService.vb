@@ -34,6 +34,8 @@ Namespace Services
         End Function
 
         Public Sub CancelTradeFoCshPositionTrnByID(ByVal qCshTrnID As String, ByVal U_ID As String, ByVal g_dtSysNow As Date) Implements ICashService.CancelTradeFoCshPositionTrnByID
+            ' The placement cancelled is taken out of the placements still to be done (it leaves the editing lists).
+            Delete("FoCshPositionTrn", "qCshTrnID", If(qCshTrnID, ""))
         End Sub
 
         Public Function DownloadAllSettledMaturity(ByVal g_CurrentCompanyID As String, ByVal TradeDate As Date, ByVal Fund As String, ByVal U_ID As String) As DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable Implements ICashService.DownloadAllSettledMaturity

@@ -35,6 +35,9 @@ Namespace Services
         End Function
 
         Public Sub ImportTranXML(ByVal CSH As String, ByVal DtBizDate As Date, ByVal errorMessage As String) Implements ICommonService.ImportTranXML
+            ' Plain stand-in: the transactions come from the Bloomberg feed's XML files, which are not here. The import is
+            ' logged as the screen reads it back (the last import of that kind, for the overwrite question).
+            Store.Insert("aaAAAAuditLog", "ActionType", "IMPORT", "TableName", CSH, "StatementValues", Text(DtBizDate), "Module", "BLOOMBERG", "ActionDate", Date.Now)
         End Sub
 
         Public Function GenerateBPAM_IncFile(ByVal ErrMsg As String) As Boolean Implements ICommonService.GenerateBPAM_IncFile
@@ -209,6 +212,7 @@ Namespace Services
         End Function
 
         Public Sub GenerateCyberbosDebitCreditNote(ByVal variable_bizDate As Date) Implements ICommonService.GenerateCyberbosDebitCreditNote
+            ' Plain stand-in: the debit and credit notes are files the server writes for the outside CyberBOS system.
         End Sub
 
         Public Sub RunAction(ByVal SQLAction As String, ByVal Error_ As String) Implements ICommonService.RunAction
@@ -220,6 +224,8 @@ Namespace Services
         End Function
 
         Public Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal p4 As String) Implements ICommonService.AddProcessLog
+            ' The process step logged (its process, status and description) where the audit log lists it.
+            Store.Insert("aaAAAAuditLog", "ActionType", "PROCESS", "TableName", sodeod, "StatementValues", CmbCycle, "Module", p4, "ActionDate", Date.Now)
         End Sub
 
         Public Sub AuditLogManual(ByVal insert As String, ByVal p2 As String, ByVal p3 As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String) Implements ICommonService.AuditLogManual
@@ -231,12 +237,15 @@ Namespace Services
         End Function
 
         Public Sub ImportXenosCycle1() Implements ICommonService.ImportXenosCycle1
+            ' Plain stand-in: the cycle 1 batch files come from the outside Xenos system, which is not here.
         End Sub
 
         Public Sub ImportXenosStatic(ByVal p1 As Boolean) Implements ICommonService.ImportXenosStatic
+            ' Plain stand-in: the static data files come from the outside Xenos system, which is not here.
         End Sub
 
         Public Sub ImportXenosCycle2() Implements ICommonService.ImportXenosCycle2
+            ' Plain stand-in: the cycle 2 batch files come from the outside Xenos system, which is not here.
         End Sub
 
     End Class

@@ -7,9 +7,11 @@ Namespace Services
         Implements IProcessingService
 
         Public Sub AdhocPriceUpload(ByVal p0 As Integer, ByVal p1 As String, ByVal p2 As String, ByVal Startdate As Date) Implements IProcessingService.AdhocPriceUpload
+            ' Plain stand-in: the prices are uploaded from the outside price files the server reads; nothing is done here.
         End Sub
 
         Public Sub AdhocUploadIndex(ByVal p0 As String, ByVal p1 As String) Implements IProcessingService.AdhocUploadIndex
+            ' Plain stand-in: the index values are uploaded from the outside files the server reads; nothing is done here.
         End Sub
 
         Public Sub AgencyMonthEndExecution(ByVal qScriptID As String, ByVal Sequence As String, ByVal EndOfMonth As Date, ByVal CurEndOfMonth As Date, ByRef msgWarning As String) Implements IProcessingService.AgencyMonthEndExecution
@@ -25,12 +27,24 @@ Namespace Services
         End Sub
 
         Public Sub BidRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal Startdate2 As Date, ByVal FundCode As String, ByVal p5 As String) Implements IProcessingService.BidRevaluation
+            ' Plain stand-in: the bid price revaluation follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub BndBackDatedTran(ByVal qFundCode As String, ByVal qStockCode As String, ByVal MasterBuyID As String, ByVal CostSC As Double, ByVal SCNetProceed As Double, ByVal UnitFaceValue As Double, ByVal psUnitFaceVal As Double, ByVal qTrnCode As String, ByVal TradeDate As Date, ByVal ValueDate As Date, ByVal RevDate As Date, ByVal TranYTM As String, ByVal qCPCode As String, ByVal TranPrice As Double, ByVal CrossTrade As String, ByVal qTranMethod As String, ByVal Remarks As String, ByVal LCD As String, ByVal NCD As String, ByVal ExchgRateSF As Double, ByVal ParcelID As String, ByVal WSPrice As Double, ByVal WSYTM As String, ByVal WSProfit As String, ByVal WSSettledValue As Double, ByVal VAT As String, ByVal p26 As String, ByVal MaturityDate As Date, ByVal qInvType As String) Implements IProcessingService.BndBackDatedTran
+            ' The back-dated bond transaction booked as a position transaction of the fund (a trade edited by the
+            ' wizard is booked again under a new ID, its old one having been reversed); valuations are rolled apart.
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("BND"), "qProductType", "BND", "MasterBuyID", MasterBuyID, "qFundCode", qFundCode, "qStockCode", qStockCode, "qTrnCode", qTrnCode,
+                   "TradeDate", TradeDate, "ValueDate", ValueDate, "AccDate", RevDate, "MaturityDate", MaturityDate, "CostSC", CostSC, "SCNetProceed", SCNetProceed, "UnitFaceValue", UnitFaceValue,
+                   "TranIncome", psUnitFaceVal, "TranYTM", TranYTM, "qCPCode", qCPCode, "TranPrice", TranPrice, "CrossTrade", CrossTrade, "qTranMethod", qTranMethod, "Remarks", Remarks,
+                   "LCD", LCD, "NCD", NCD, "ExchgRateSF", ExchgRateSF, "ParcelID", ParcelID, "WSPrice", WSPrice, "WSYTM", WSYTM, "WSProfit", WSProfit, "WSSettledValue", WSSettledValue,
+                   "VAT", VAT, "qInvType", qInvType, "KeyInDate", Date.Now)
         End Sub
 
         Public Sub BndBackDatedTranwithUpdateStatus(ByVal qFundCode As String, ByVal qStockCode As String, ByVal BndBuyTrnID As String, ByVal Cost As Double, ByVal Proceed As Double, ByVal FaceValue As Double, ByVal AccInt As Double, ByVal qTrnCode As String, ByVal TradeDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal Yield As Double, ByVal qCPCode As String, ByVal Price As Double, ByVal CrossTrade As String, ByVal qTranMethod As String, ByVal MmEditRemark As String, ByVal LCD As String, ByVal NCD As String, ByVal ExchgRateSF As Double, ByVal ParID As String, ByVal WSPrice As Double, ByVal WSYield As Double, ByVal WSProfit As String, ByVal WSSettledValue As Double, ByVal OtherFees As Double, ByVal qInstructionID As String, ByVal MaturityDate As Date, ByVal qInvType As String, ByVal qBndTrnID As String, ByVal p30 As Boolean, ByVal AutoIncomeWithdrawal As String) Implements IProcessingService.BndBackDatedTranwithUpdateStatus
+            ' The front office deal (qBndTrnID) booked back-dated on the accounting date given, and marked uploaded (T).
+            BndBackDatedTran(qFundCode, qStockCode, BndBuyTrnID, Cost, Proceed, FaceValue, AccInt, qTrnCode, TradeDate, ValueDate, AccDate, Text(Yield), qCPCode, Price, CrossTrade, qTranMethod,
+                             MmEditRemark, LCD, NCD, ExchgRateSF, ParID, WSPrice, Text(WSYield), WSProfit, WSSettledValue, "", "", MaturityDate, qInvType)
+            If Store.Find("qBndTrnID", "FoBndPositionTrn", "qBndTrnID", qBndTrnID) IsNot Nothing Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", qBndTrnID, "Uploaded", "T")
         End Sub
 
         Public Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal p1 As String, ByVal p2 As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal p6 As String, ByVal p7 As String, ByVal v_dblNewPrice As Double, ByVal p9 As Integer, ByVal p10 As Integer, ByVal Comment As String, ByVal p12 As String, ByVal p13 As String, ByVal p14 As Integer, ByVal p15 As Integer, ByVal p16 As String, ByVal p17 As String) Implements IProcessingService.BndSaveBackDatedTransactions
@@ -38,6 +52,7 @@ Namespace Services
         End Sub
 
         Public Sub BondReDiminution(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ChkAccInt As Boolean) Implements IProcessingService.BondReDiminution
+            ' Plain stand-in: the bond diminution roll follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub BondRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String, ByVal ChkAccInt As Boolean) Implements IProcessingService.BondRevaluation
@@ -52,6 +67,12 @@ Namespace Services
         End Sub
 
         Public Sub CreateBAEvent(ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal CP As String, ByVal TrnCcy As String, ByVal IntRate As Decimal, ByVal TradeVolume As Double, ByVal CustodianCode As String, ByVal SourceBankAcc As String, ByVal Remarks As String, ByVal KeyInBy As String, ByVal KeyInDate As Date, ByVal TrnID As String, ByVal OverWriteAccDate As Boolean, ByVal PlacementAccDate As Date, ByVal OverWriteMatAccDate As Boolean, ByVal MatureDate As Date, ByVal AutoSettleMaturity As Boolean, ByVal IntRcv As String, ByVal BACode As String, ByVal PaidAmount As Double) Implements IProcessingService.CreateBAEvent
+            ' The cash between accounts (BA) placement booked as one cash event (HP), as RecreateCashEvent books a placement:
+            ' a new one, or the one of the TrnID given; the BA number is its ParcelID and the amount paid is kept with it.
+            Dim sTrnID As String = If(String.IsNullOrEmpty(TrnID), Store.NextNo("CSE"), TrnID)
+            RecreateCashEvent("HP", FundCode, StockCode, TradeDate, MaturityDate, CP, TrnCcy, IntRate, TradeVolume, CustodianCode, SourceBankAcc, Remarks, KeyInBy, KeyInDate, sTrnID,
+                              OverWriteAccDate, PlacementAccDate, OverWriteMatAccDate, MatureDate, Text(AutoSettleMaturity), Val(IntRcv), "", 0)
+            Upsert("BoCshEventTrn", 1, "qEventTrxID", sTrnID, "ParcelID", BACode, "PaidAmount", PaidAmount)
         End Sub
 
         Public Sub CreateMargin(ByVal TrnType As String, ByVal FundCode As String, ByVal p2 As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal CPCode As String, ByVal SettCurrency As String, ByVal p7 As Integer, ByVal TopUp As String, ByVal FacilityId As String, ByVal BankAccNo As String, ByVal Remark As String, ByVal KeyInBy As String, ByVal KeyInDate As Date, ByVal BackDate As Boolean, ByVal BackDate2 As Boolean, ByVal p16 As Boolean, ByVal p17 As Integer) Implements IProcessingService.CreateMargin
@@ -61,6 +82,7 @@ Namespace Services
         End Sub
 
         Public Sub CSHReDiminution(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String, ByVal StockCode As String) Implements IProcessingService.CSHReDiminution
+            ' Plain stand-in: the cash diminution roll follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub CSHRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String) Implements IProcessingService.CSHRevaluation
@@ -83,6 +105,9 @@ Namespace Services
         End Sub
 
         Public Sub EditReverseRollCashEvent(ByVal EntryMode As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal CP As String, ByVal TrnCcy As String, ByVal IntRate As Decimal, ByVal TradeVolume As Double, ByVal CustodianCode As String, ByVal SourceBankAcc As String, ByVal Remarks As String, ByVal KeyInBy As String, ByVal KeyInDate As Date, ByVal TrnID As String, ByVal OverWriteAccDate As Boolean, ByVal PlacementAccDate As Date, ByVal OverWriteMatAccDate As Boolean, ByVal MatureDate As Date, ByVal AutoSettleMaturity As Boolean, ByVal IntRcv As String, ByVal Omnibus As String, ByVal CshValuationMethod As Integer) Implements IProcessingService.EditReverseRollCashEvent
+            ' The placement of the TrnID given booked again with the details edited (EntryMode: its transaction code).
+            RecreateCashEvent(EntryMode, FundCode, StockCode, TradeDate, MaturityDate, CP, TrnCcy, IntRate, TradeVolume, CustodianCode, SourceBankAcc, Remarks, KeyInBy, KeyInDate, TrnID,
+                              OverWriteAccDate, PlacementAccDate, OverWriteMatAccDate, MatureDate, Text(AutoSettleMaturity), Val(IntRcv), Omnibus, CshValuationMethod)
         End Sub
 
         Public Sub EQTRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String) Implements IProcessingService.EQTRevaluation
@@ -131,6 +156,7 @@ Namespace Services
         End Sub
 
         Public Sub GenerateCurrencyShadow(ByVal FundCode As String, ByVal Startdate As Date) Implements IProcessingService.GenerateCurrencyShadow
+            ' Plain stand-in: the shadow portfolio is generated by the server's own processing; nothing is done here.
         End Sub
 
         Public Function GenerateDistributionEqualisationtoMJ(ByVal Startdate As Date, ByVal Enddate As Date, ByVal FundGrpCode As String, ByVal Remarks As String, ByRef Err As String) As Boolean Implements IProcessingService.GenerateDistributionEqualisationtoMJ
@@ -139,9 +165,22 @@ Namespace Services
         End Function
 
         Public Sub GenerateRadarAudit(ByVal AuditDate As Date, ByVal FlagInitial As Boolean) Implements IProcessingService.GenerateRadarAudit
+            ' Plain stand-in: the audit of the day's holdings against the limits is the server's compliance engine's own work; nothing is done here.
         End Sub
 
         Public Sub GenerateSBLBillingArchiveMst(ByVal p0 As String, ByVal CPCode As String, ByVal AccDate As Date, ByVal SettDate As Date, ByVal AccDate2 As Date, ByVal Remarks As String) Implements IProcessingService.GenerateSBLBillingArchiveMst
+            ' Each pending billing of the lending agent (CPCode, "%%" for all) is generated: a billing event on its SBL
+            ' position on the accounting date, settled on the settlement date, listed as billed (2), and no longer pending.
+            For Each pending As DataRow In PlainRows("SBLBillingAmountTrn", "qCPCode", AllOr(CPCode)).Rows
+                Dim eventID As String = NextNo("SBB")
+                Dim monthEnd As Date = New Date(AccDate.Year, AccDate.Month, 1).AddMonths(1).AddDays(-1)
+                Insert("BoAAAPositionTrn", "qEventTrxID", eventID, "qMasterID", pending("qMasterID"), "qProductType", "SBL", "qFundCode", pending("qFundCode"), "qStockCode", pending("qStockCode"),
+                       "qCPCode", pending("qCPCode"), "AccDate", AccDate, "PayDate", SettDate, "SCNetProceed", pending("BillingAmt"), "Remarks", Remarks)
+                Insert("v_BoAAAPositionTrnXtra", "qEventTrxID", eventID, "qMasterID", pending("qMasterID"), "qFundCode", pending("qFundCode"), "qStockCode", pending("qStockCode"), "qCPCode", pending("qCPCode"),
+                       "AccDate", AccDate, "MonthEndDate", monthEnd, "SCNetProceed", pending("BillingAmt"), "BillingAmt", pending("BillingAmt"), "TranExpenses", pending("TranExpenses"),
+                       "SettCurrency", pending("SettCurrency"), "CurrExchgRate", pending("CurrExchgRate"), "Remarks", Remarks, "CshRollOverFlag", 2)
+            Next
+            Delete("SBLBillingAmountTrn", "qCPCode", AllOr(CPCode))
         End Sub
 
         Public Sub GenerateSpecialIndex(ByVal DTIndex As DataTable, ByVal GenStartDate As Date, ByVal GenEndDate As Date, ByVal p3 As String) Implements IProcessingService.GenerateSpecialIndex
@@ -166,6 +205,7 @@ Namespace Services
         End Function
 
         Public Sub ImportBndSecFrmBloombergTxt(ByVal FilePath As String, ByVal p1 As String, ByVal p2 As String) Implements IProcessingService.ImportBndSecFrmBloombergTxt
+            ' Plain stand-in: the bond securities are imported from the Bloomberg file the server reads; nothing is done here.
         End Sub
 
         Public Function ImportMarketCapNYield(ByVal DTDivNMarketCap As DataTable, ByRef Err As String) As String Implements IProcessingService.ImportMarketCapNYield
@@ -232,6 +272,16 @@ Namespace Services
         End Sub
 
         Public Sub RecreateFWDEvent(ByVal GroupID As String, ByVal MasterID As String, ByVal TransType As String, ByVal FundCode As String, ByVal dtTradeDate As Date, ByVal SpotDate As Date, ByVal MatDate As Date, ByVal AccDate As Date, ByVal FXDate As Date, ByVal KindfFX As Double, ByVal FwdPtBnk As Double, ByVal FIID As String, ByVal FwdPt As Decimal, ByVal FwdPtClient As Decimal, ByVal FwdPointBnk As Decimal, ByVal DealRate As Decimal, ByVal dbpurchasecost As Decimal, ByVal SettleBnkAmt As Double, ByVal WSProfit As Double, ByVal SettleCurr As String, ByVal StockCode As String, ByVal p21 As String, ByVal Remarks As String, ByVal DateTime As Date, ByVal KeyInBy As String, ByVal ParcelID As String, ByVal p26 As Boolean, ByVal AutoSettle As String, ByVal p28 As Boolean, ByVal HedgeTagKey As String, ByVal MasterBuyID As String, ByVal ValCode As String, ByVal OpenRefNo As String, ByVal PurchaseDate As Date, ByVal RefNo As String, ByVal RefRateClose As Decimal, ByVal DeliverFX As Integer) Implements IProcessingService.RecreateFWDEvent
+            ' The forward deal (TransType WO opens, WC closes the holding MasterBuyID) booked as a position transaction
+            ' of its group (GroupID; a new one, or the one edited); an open is held as the holding MasterID (a new one when none).
+            Dim sGroupID As String = If(String.IsNullOrEmpty(GroupID), NextNo("FWG"), GroupID)
+            Dim sMasterID As String = If(String.IsNullOrEmpty(MasterID), If(TransType = "WO", NextNo("FWD"), MasterBuyID), MasterID)
+            Dim deal As Object() = {"qMasterID", sMasterID, "ParcelID", ParcelID, "qFundCode", FundCode, "qStockCode", StockCode, "qTrnCode", TransType, "qCPCode", FIID, "TradeDate", dtTradeDate,
+                                    "AccDate", AccDate, "PurchaseDate", PurchaseDate, "MaturityDate", MatDate, "PayDate", SpotDate, "UnitFaceValue", KindfFX, "TranPrice", DealRate, "fRefPrice", dbpurchasecost,
+                                    "fTranRefPrice", RefRateClose, "WSPrice", FwdPt, "WSProfit", WSProfit, "WSSettledValue", SettleBnkAmt, "SettCurrency", SettleCurr, "ContractNote", RefNo, "ValCode", ValCode,
+                                    "MasterBuyID", MasterBuyID, "vaHedgeTagKey", HedgeTagKey, "Remarks", Remarks, "KeyInBy", KeyInBy, "KeyInDate", DateTime}
+            Upsert("BoAAAPositionTrn", 1, New Object() {"qEventTrxID", sGroupID}.Concat(deal).ToArray())
+            If TransType = "WO" Then Upsert("BoAAAPositionMstHst", 1, deal.Concat(New Object() {"qEventTrxID", sGroupID}).ToArray())
         End Sub
 
         Public Sub ReverseRepoToCshEvent(ByVal TrnCode As String, ByVal Currency As String, ByVal SearchSecurityCode As String, ByVal PlacementDate As Date, ByVal ValueDate As Date, ByVal Maturity As Date, ByVal StockCode As String, ByVal SecurityCode As String, ByVal IntRate As String, ByVal Qty As Double, ByVal CustodianCPCode As String, ByVal SourceBankAcc As String, ByVal PayType As String, ByVal KeyInBy As String, ByVal AccDate As Date, ByVal BackDate As Boolean, ByVal BackDate2 As Boolean, ByVal AutoSettle As String, ByVal AutoSettleInt As Double, ByVal p19 As String, ByVal TotalNominalUnitAmount As Double, ByVal IsRepo As Boolean, ByVal DTCollateral As DataTable, ByVal DTMargin As DataTable, ByVal Threshold As Double) Implements IProcessingService.ReverseRepoToCshEvent
@@ -260,6 +310,14 @@ Namespace Services
         End Sub
 
         Public Sub ReverseUpliftment(ByVal qMasterID As String) Implements IProcessingService.ReverseUpliftment
+            ' The placement's uplift is undone: its holding takes back the maturity, rate and interest it is stored with.
+            Dim held As DataTable = PlainRows("BoAAAPositionMstHst", "qMasterID", If(qMasterID, ""))
+            If held.Rows.Count = 0 OrElse Store.Find("qMasterID", "v_BoAAAPositionMstHst", "qMasterID", qMasterID) Is Nothing Then Return
+            Dim restored As New List(Of Object) From {"qMasterID", qMasterID}
+            For Each column As String In {"MaturityDate", "PurchaseYTM", "AccruedInterest"}
+                If held.Columns.Contains(column) Then restored.AddRange({column, held.Rows(0)(column)})
+            Next
+            Upsert("v_BoAAAPositionMstHst", 1, restored.ToArray())
         End Sub
 
         Public Sub RollBondService(ByVal RevDate As Date, ByRef Msg As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal MasterBuyID As String, ByVal p5 As Boolean) Implements IProcessingService.RollBondService
@@ -283,9 +341,11 @@ Namespace Services
         End Sub
 
         Public Sub RollEQTExpenses(ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String, ByVal p3 As String, ByVal ExpFlag As Integer, ByVal GSTExpFlag As Integer) Implements IProcessingService.RollEQTExpenses
+            ' Plain stand-in: the end-of-day roll of equity expenses follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub RollExchange(ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String) Implements IProcessingService.RollExchange
+            ' Plain stand-in: the end-of-day roll of exchange follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub RollFWD(ByVal Startdate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String, ByVal p4 As String) Implements IProcessingService.RollFWD
@@ -293,6 +353,7 @@ Namespace Services
         End Sub
 
         Public Sub RollGains(ByVal Startdate As Date, ByVal EndDate As Date, ByVal p2 As String, ByVal FundGroup As String, ByVal StockCode As String, ByVal IsFundGroup As Boolean) Implements IProcessingService.RollGains
+            ' Plain stand-in: the end-of-day roll of gains follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Function RollGLCode(ByVal FundCode As String, ByVal Startdate As Date, ByVal Enddate As Date) As Boolean Implements IProcessingService.RollGLCode
@@ -308,6 +369,7 @@ Namespace Services
         End Sub
 
         Public Sub RollNAV(ByVal p0 As Integer, ByVal Startdate As Date, ByVal FundGroup As String, ByVal p3 As String, ByVal p4 As String, ByVal IsFundGroup As Boolean) Implements IProcessingService.RollNAV
+            ' Plain stand-in: the end-of-day roll of the NAV follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub RollSBL(ByVal TradeDate As Date, ByVal qFundCode As String, ByVal qStockCode As String, ByVal p3 As Boolean, ByRef Msg As String) Implements IProcessingService.RollSBL
@@ -315,6 +377,7 @@ Namespace Services
         End Sub
 
         Public Sub RollTrialBalance(ByVal Startdate As Date, ByVal FundGroup As String, ByVal IsFundGroup As Boolean) Implements IProcessingService.RollTrialBalance
+            ' Plain stand-in: the end-of-day roll of the trial balance follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub RollUTF(ByVal Startdate As Date, ByVal FundGroup As String, ByVal StockCode As String, ByRef Msg As String, ByVal p4 As Boolean) Implements IProcessingService.RollUTF
@@ -357,6 +420,7 @@ Namespace Services
         End Sub
 
         Public Sub SodGenTranCsh(ByVal p0 As Integer, ByVal p1 As String) Implements IProcessingService.SodGenTranCsh
+            ' Plain stand-in: the cash flows are regenerated by the server's start-of-day processing; nothing is done here.
         End Sub
 
         Public Sub SplitServNGSTFee(ByVal FundCode As String, ByVal Startdate As Date, ByVal PaymentType As String, ByVal PaymentDate As Date, ByVal Payment As Boolean, ByVal UTFlg As Integer, ByRef Count As Integer) Implements IProcessingService.SplitServNGSTFee
@@ -364,6 +428,7 @@ Namespace Services
         End Sub
 
         Public Sub TargetEODCorrection(ByVal Cycle As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal ProductType As String, ByVal p4 As String, ByVal p5 As String) Implements IProcessingService.TargetEODCorrection
+            ' Plain stand-in: the end-of-day correction follows rules only the server holds; nothing is done here.
         End Sub
 
         Public Sub TranProcessing(ByVal ProductType As String, ByVal Cycle As Integer, ByRef Pending As Integer, ByRef Done As Integer, ByRef Failed As Integer, ByRef Msg As String, ByVal UTFlag As String) Implements IProcessingService.TranProcessing
@@ -380,9 +445,14 @@ Namespace Services
         End Function
 
         Public Sub UpdateAssetCode(ByVal StockCode As String, ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String, ByVal AssetAccType As String, ByVal KeyInBy As String) Implements IProcessingService.UpdateAssetCode
+            ' The stock's transactions of the fund (every fund for "%%") traded in the period take the asset account type given.
+            For Each tran As DataRow In PlainRows("BoAAAPositionTrn", "qStockCode", StockCode, "qFundCode", AllOr(FundCode)).Rows
+                If InRange(tran, "TradeDate", Startdate, EndDate) Then Upsert("BoAAAPositionTrn", 1, "qEventTrxID", tran("qEventTrxID"), "qAssetAccType", AssetAccType, "KeyInBy", KeyInBy)
+            Next
         End Sub
 
         Public Sub UpdateBetaXls(ByVal p0 As String, ByVal p1 As String) Implements IProcessingService.UpdateBetaXls
+            ' Plain stand-in: the betas are read from the outside spreadsheet the server reads; nothing is done here.
         End Sub
 
         Public Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal p5 As String) Implements IProcessingService.UpdateBndLCDNCD
@@ -390,15 +460,20 @@ Namespace Services
         End Sub
 
         Public Sub UpdateInvestmentType(ByVal MasterId As String, ByVal Startdate As Date, ByVal Invtype As String, ByVal LabelCurrentInvtype As String) Implements IProcessingService.UpdateInvestmentType
+            ' The holding (MasterId) takes the investment type given.
+            If Store.Find("qMasterID", "BoAAAPositionMstHst", "qMasterID", MasterId) IsNot Nothing Then Upsert("BoAAAPositionMstHst", 1, "qMasterID", MasterId, "qInvType", Invtype)
         End Sub
 
         Public Sub UpdateIssuerSizeXls(ByVal p0 As String, ByVal p1 As String) Implements IProcessingService.UpdateIssuerSizeXls
+            ' Plain stand-in: the issuer sizes are read from the outside spreadsheet the server reads; nothing is done here.
         End Sub
 
         Public Sub UpdateRatingBondWeb(ByVal p0 As String, ByVal p1 As String) Implements IProcessingService.UpdateRatingBondWeb
+            ' Plain stand-in: the bond ratings are read from the outside rating web feed; nothing is done here.
         End Sub
 
         Public Sub UpdateSettleBankAcc() Implements IProcessingService.UpdateSettleBankAcc
+            ' Plain stand-in: the omnibus settlement bank accounts are set by the server's end-of-day rules; nothing is done here.
         End Sub
 
         Public Sub UpdateSettlementTrnbyTrnID(ByVal arrDataIn As String(), ByVal Backdated As Boolean, ByVal AccDate As Date, ByVal PayMode As String, ByVal PayRef As String, ByVal Remarks As String, ByRef RecActSettle As Integer, ByRef RecActNotSettle As Integer) Implements IProcessingService.UpdateSettlementTrnbyTrnID
@@ -428,12 +503,15 @@ Namespace Services
         End Sub
 
         Public Sub UploadCcySCBVCAMTranProc(ByVal Startdate As Date, ByVal p1 As String, ByVal p2 As String) Implements IProcessingService.UploadCcySCBVCAMTranProc
+            ' Plain stand-in: the currency rates are uploaded from the custodian's outside files; nothing is done here.
         End Sub
 
         Public Sub UploadPriceDP(ByVal p0 As Integer, ByVal Startdate As Date, ByVal p2 As String, ByVal p3 As String) Implements IProcessingService.UploadPriceDP
+            ' Plain stand-in: the prices are uploaded from the outside price provider's files; nothing is done here.
         End Sub
 
         Public Sub UploadPriceSCBVCAMTranProc(ByVal Startdate As Date, ByVal p1 As String, ByVal p2 As String) Implements IProcessingService.UploadPriceSCBVCAMTranProc
+            ' Plain stand-in: the prices are uploaded from the custodian's outside files; nothing is done here.
         End Sub
 
         Public Sub UTFRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String) Implements IProcessingService.UTFRevaluation

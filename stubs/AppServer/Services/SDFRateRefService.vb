@@ -19,6 +19,7 @@ Namespace Services
         End Sub
 
         Public Sub DownloadEqtPriceFromFendarenApi(ByVal StartDate As Date, ByVal item As String) Implements ISDFRateRefService.DownloadEqtPriceFromFendarenApi
+            ' Plain stand-in: the prices are downloaded from the outside price provider's web service, which is not here.
         End Sub
 
         Public Sub GenSpeicalIndexByBatch(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable) Implements ISDFRateRefService.GenSpeicalIndexByBatch

@@ -207,6 +207,8 @@ Namespace Services
         End Sub
 
         Public Sub UpdateSODSequenceTo1(ByVal Cycle As Integer) Implements ISDFSODEODService.UpdateSODSequenceTo1
+            ' The cycle's start of day begins again at its first step.
+            If Store.Find("qCycle", "_aaAAACycleSdf", "qCycle", Cycle) IsNot Nothing Then Upsert("_aaAAACycleSdf", 1, "qCycle", Cycle, "CurSeq", 1)
         End Sub
 
         Public Function UpdateUploadStaticNPriceFromMStar(ByRef Msg As String, ByRef Err As String) As Boolean Implements ISDFSODEODService.UpdateUploadStaticNPriceFromMStar
