@@ -80,4 +80,71 @@ Public Class ServerOperationsATests
         Assert.Equal({"Billed"}, status.ToArray())
     End Sub
 
+    ' PORTFOLIO > Currency Forward Deal Entry, Edit: a forward close picked from the deal listing, its remarks
+    ' changed and saved, is listed again with them (the deal's holding row and its event hold the change).
+    <Fact>
+    Public Sub EditedForwardDealIsListedAgainWithTheChange()
+        SignIn()
+        Dim master As String = UniqueCode("FWM"), group As String = UniqueCode("FWG")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", master, "ParcelID", master & "P", "qFundCode", "FUND01", "qStockCode", "FWD*USD*MYR*CUST01", "qProductType", "FWD", "qTrnCode", "WC",
+                               "qCPCode", "CUST01", "qEventTrxID", group, "TradeDate", New Date(2026, 2, 2), "AccDate", New Date(2026, 2, 2), "PurchaseDate", New Date(2026, 1, 5), "PayDate", New Date(2026, 2, 4),
+                               "MaturityDate", New Date(2027, 4, 15), "NCD", New Date(2027, 4, 13), "UnitFaceValue", -30000D, "TranPrice", 4.3D, "fRefPrice", 4.3D, "fTranRefPrice", 4.3D, "WSPrice", 4.3D,
+                               "WSProfit", 0D, "WSSettledValue", 129000D, "SCNetProceed", 129000D, "SettCurrency", "MYR", "ContractNote", "CN" & master, "ValCode", "VAL01", "MasterBuyID", "FWDMSTJ1",
+                               "vaHedgeTagKey", "HTKJ1", "qEvtDeclareID", "", "CrossTrade", "0", "Remarks", "Forward close")
+        Dim myUc As New UcRPCurrencyForwardBO()
+        Dim listedRemarks As String = Nothing
+        OpenTab(myUc, "Currency Forward Deal Entry",
+                Sub()
+                    WhenShown(Of FormFWDTrnListing)(Sub(dialog)
+                                                        Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                        CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(grid, "qMasterID").IndexOf(master)
+                                                        Press(dialog, "BtnOK")
+                                                    End Sub)
+                    Press(myUc, "btnEdit")
+                    Assert.Equal(master, myUc.txtMasterID.Text)
+                    myUc.rtbRemarks.Text = "Forward close amended"
+                    Press(myUc, "btnSave")
+                    WhenShown(Of FormFWDTrnListing)(Sub(dialog)
+                                                        Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                        listedRemarks = ListedIn(grid, "Remarks")(ListedIn(grid, "qMasterID").IndexOf(master))
+                                                        Press(dialog, "BtnCancel")
+                                                    End Sub)
+                    Press(myUc, "btnEdit")
+                End Sub)
+        Assert.Equal("Forward close amended", listedRemarks)
+        Assert.Equal("Forward close amended", AppServer.Store.Table("BoAAAPositionTrn").Select("qEventTrxID = '" & group & "'")(0)("Remarks"))
+    End Sub
+
+    ' PORTFOLIO > Cash Deal Entry Screen, cash between accounts (BA): the placement saved with its BA number and
+    ' amount paid reaches the server as a cash event of its own (HP) carrying them.
+    <Fact>
+    Public Sub CashBetweenAccountsPlacementIsBookedWithItsBaNumber()
+        SignIn()
+        Dim uc As New UCRCBoCashDealEntry
+        Dim baNumber As String = UniqueCode("BA"), remark As String = UniqueCode("BA placement ")
+        OpenTab(uc, "Placement Entry",
+                Sub()
+                    Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND01")
+                    Find(Of DevExpress.XtraEditors.ComboBoxEdit)(uc, "CmdTranCode").SelectedIndex = 2
+                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbFI").SetMyValue("CPP5")
+                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbMMType").SetMyValue("FDP")
+                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSettCur").SetMyValue("MYR")
+                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSourceBankAcc").SetMyValue("S5A-ACC-01")
+                    Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtTradeDate").DateTime = bizDate
+                    Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtMaturityDate").DateTime = bizDate.AddDays(30)
+                    Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcIntRate").EditValue = 3.65D
+                    Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtAmount").Text = "500000"
+                    Find(Of DevExpress.XtraEditors.TextEdit)(uc, "teBACode").Text = baNumber
+                    Find(Of DevExpress.XtraEditors.TextEdit)(uc, "tePaidAmount").Text = "498500"
+                    Find(Of RichTextBox)(uc, "rtbRemarks").Text = remark
+                    Press(uc, "btnSave")
+                End Sub)
+        Dim saved As DataRow() = AppServer.Store.Table("BoCshEventTrn").Select("Remarks = '" & remark & "'")
+        Assert.Equal(1, saved.Length)
+        Assert.Equal({"HP", "FUND01", "FDP*MYR*CPP5", baNumber}, {"qTrnCode", "qFundCode", "qStockCode", "ParcelID"}.Select(Function(c) Convert.ToString(saved(0)(c))).ToArray())
+        Assert.Equal(500000D, CDec(saved(0)("UnitFaceValue")))
+        Assert.Equal(498500D, CDec(saved(0)("PaidAmount")))
+    End Sub
+
 End Class
