@@ -10,7 +10,7 @@ Namespace RS_SDFCP
         <OperationContract()>
         Sub AddAgentPayment(ByVal DTSave As DataTable, ByVal PayDate As Date, ByVal AssetClass As String, ByVal BusinessType As String)
         <OperationContract()>
-        Sub CalcCapitalInjSalesCharge(ByVal AccountingDate As Date, ByVal FundCode As String, ByVal CurrencyCode As String, ByVal TrAmount As String, ByVal StockCurr As String, ByVal arg5 As Boolean, ByVal SalesChargeRate As String, ByVal SalesCharge As Decimal, ByVal TaxSalesCharged As Decimal)
+        Sub CalcCapitalInjSalesCharge(ByVal AccountingDate As Date, ByVal FundCode As String, ByVal CurrencyCode As String, ByVal TrAmount As String, ByVal StockCurr As String, ByVal arg5 As Boolean, ByVal SalesChargeRate As String, ByRef SalesCharge As Decimal, ByRef TaxSalesCharged As Decimal)
         <OperationContract()>
         Function CancelPayment(ByVal PaymentFile As DataTable) As Boolean
         <OperationContract()>

@@ -20,7 +20,7 @@ Namespace RS_SDFCP
             Channel.AddAgentPayment(DTSave, PayDate, AssetClass, BusinessType)
         End Sub
 
-        Public Sub CalcCapitalInjSalesCharge(ByVal AccountingDate As Date, ByVal FundCode As String, ByVal CurrencyCode As String, ByVal TrAmount As String, ByVal StockCurr As String, ByVal arg5 As Boolean, ByVal SalesChargeRate As String, ByVal SalesCharge As Decimal, ByVal TaxSalesCharged As Decimal) Implements ISDFCPService.CalcCapitalInjSalesCharge
+        Public Sub CalcCapitalInjSalesCharge(ByVal AccountingDate As Date, ByVal FundCode As String, ByVal CurrencyCode As String, ByVal TrAmount As String, ByVal StockCurr As String, ByVal arg5 As Boolean, ByVal SalesChargeRate As String, ByRef SalesCharge As Decimal, ByRef TaxSalesCharged As Decimal) Implements ISDFCPService.CalcCapitalInjSalesCharge
             Channel.CalcCapitalInjSalesCharge(AccountingDate, FundCode, CurrencyCode, TrAmount, StockCurr, arg5, SalesChargeRate, SalesCharge, TaxSalesCharged)
         End Sub
 

@@ -6,7 +6,9 @@ Namespace RS_Transaction
             Inherits FendarenDataTable(Of BoEqtEvtDecTmpRow)
 
             Public Sub New()
-                MyBase.New("BoEqtEvtDecTmp", "DeclareDate", GetType(DateTime), "Delete", GetType(String), "Description", GetType(String), "ExDate", GetType(DateTime), "PayDate", GetType(DateTime), "qEvtID", GetType(String), "qStockCode", GetType(String))
+                ' In the order the announcement list reads them by position (event, stock, ex, declare and pay
+                ' dates, remarks); the list adds its own Delete column.
+                MyBase.New("BoEqtEvtDecTmp", "qEvtID", GetType(String), "qStockCode", GetType(String), "ExDate", GetType(DateTime), "DeclareDate", GetType(DateTime), "PayDate", GetType(DateTime), "Description", GetType(String))
             End Sub
 
             Public Function NewBoEqtEvtDecTmpRow() As BoEqtEvtDecTmpRow

@@ -22,15 +22,29 @@ Namespace Services
         End Function
 
         Public Sub ClearOutdatedManualEvent(ByVal LstBoBizDate As Date) Implements IRadarStockService.ClearOutdatedManualEvent
+            ' Plain stand-in: clearing the corporate events obtained from the exchange's announcement
+            ' file goes with their import (ImportManualEventDec), the real server's processing of an
+            ' outside file that is not here; the events stored stay.
         End Sub
 
         Public Sub DeleteAllCTMDownloadByBrokerByCycle(ByVal qCPCode As String, ByVal LocalForeign As Integer) Implements IRadarStockService.DeleteAllCTMDownloadByBrokerByCycle
+            ' The broker's trades downloaded from CTM (order group CTM) of the cycle's business day, before
+            ' they are downloaded again.
+            Dim tradeDate As Date = Calendar.BizDate(LocalForeign, 0)
+            For Each trade As DataRow In Table("FoEqtPositionTrn").Select().Where(Function(r) Matches(r, {"OrderGrpID", "CTM", "qCPCode", qCPCode}) AndAlso InRange(r, "TradeDate", tradeDate, tradeDate))
+                Delete("FoEqtPositionTrn", "qOrderID", trade("qOrderID"), "OrderGrpID", "CTM")
+            Next
         End Sub
 
         Public Sub DeleteAllFoEqtPositionTrn() Implements IRadarStockService.DeleteAllFoEqtPositionTrn
+            ' Plain stand-in: the equity orders brought in by the Bloomberg AIM import are cleared before
+            ' it is run again; that import (CommonService.ImportTranXML) is the real server's processing of
+            ' an outside feed that is not here, so no order stored came from it and all stay.
         End Sub
 
         Public Sub DeleteAllTran() Implements IRadarStockService.DeleteAllTran
+            ' The batch upload's temporary table is emptied.
+            Delete("FoEqtBatchTrn")
         End Sub
 
         Public Sub DeleteManualEventByEvtID(ByVal qEvtID As String) Implements IRadarStockService.DeleteManualEventByEvtID
@@ -568,6 +582,8 @@ Namespace Services
         End Function
 
         Public Sub UpdateAllocatedPoolTradeByMultipleStkTrnID(ByVal SelectedTranList As String) Implements IRadarStockService.UpdateAllocatedPoolTradeByMultipleStkTrnID
+            ' Plain stand-in: marking the pool trades allocated is the real server's own step of its pool
+            ' allocation, kept in its own columns of the trades; none of the tables here holds that mark.
         End Sub
 
         Public Sub UpdateBoEqtEvtDeclareManualTrn(ByVal DT As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable) Implements IRadarStockService.UpdateBoEqtEvtDeclareManualTrn

@@ -48,6 +48,8 @@ Namespace Services
         End Function
 
         Public Sub DeleteIncomeDistMethodByStock(ByVal StockCode As String) Implements IRadarUTFService.DeleteIncomeDistMethodByStock
+            ' Every fund's distribution method for the stock.
+            Delete("aaUTFIncomeDistMethodSdf", "qStockCode", StockCode)
         End Sub
 
         Public Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarUTFService.EmailOrderSlip
@@ -190,6 +192,11 @@ Namespace Services
         End Function
 
         Public Sub GetIncomeDistUnitbyStock(ByVal StockCode As String, ByVal EntitlementDate As Date, ByVal arg2 As String, ByVal calcDistPerUnit As Decimal, ByRef Rate As Double, ByRef Units As Double, ByVal CashEPF As String, ByVal CompanyID As String) Implements IRadarUTFService.GetIncomeDistUnitbyStock
+            ' Rate (the screen's total units): the units of the stock that the funds hold (BoAAAPositionMstHst).
+            ' Units (the units under withholding tax) stay 0: which unit holders bear withholding tax is the
+            ' real server's rule over its unit holder register, which is not here.
+            Rate = CDbl(SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qStockCode", StockCode))
+            Units = 0
         End Sub
 
         Public Function GetNonSelectedScriptByRootScript(ByVal ProcessTypeID As String) As DsProUTFFo.BoUTFProcessSequenceSdfDataTable Implements IRadarUTFService.GetNonSelectedScriptByRootScript
@@ -422,6 +429,16 @@ Namespace Services
         End Function
 
         Public Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal arg0 As String, ByVal qUTFTrnID As String) Implements IRadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID
+            ' The order's status, kept in its Uploaded column (C cancelled, A approved, R rejected).
+            Dim orders As DataTable = Table("FoUTFPositionTrn")
+            SyncLock orders
+                If Not orders.Columns.Contains("qUTFTrnID") Then Return
+                If Not orders.Columns.Contains("Uploaded") Then orders.Columns.Add("Uploaded", GetType(String))
+                For Each order As DataRow In orders.Select().Where(Function(r) Same(r("qUTFTrnID"), qUTFTrnID))
+                    order("Uploaded") = arg0
+                Next
+                orders.AcceptChanges()
+            End SyncLock
         End Sub
 
         Public Sub UpdateIncomeDistMethodSdf(ByVal objDt As DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable) Implements IRadarUTFService.UpdateIncomeDistMethodSdf

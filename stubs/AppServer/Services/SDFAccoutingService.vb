@@ -7,6 +7,16 @@ Namespace Services
         Implements ISDFAccoutingService
 
         Public Sub AddToFeeAccrualTable(ByVal SourceFundCode As String, ByVal FundCode As String) Implements ISDFAccoutingService.AddToFeeAccrualTable
+            ' The source fund's fee accruals (the template "DF" for a new fund) are copied to the fund, each
+            ' fee type it does not have yet.
+            For Each fee As DataRow In Filtered(New dsSDFAccounting.BoAAAFeeAccrualSdfDataTable, "qFundCode", SourceFundCode).Rows
+                If Filtered(New dsSDFAccounting.BoAAAFeeAccrualSdfDataTable, "qFundCode", FundCode, "qFeeType", fee("qFeeType")).Rows.Count > 0 Then Continue For
+                Dim values As New List(Of Object)
+                For Each column As DataColumn In fee.Table.Columns
+                    values.AddRange({column.ColumnName, If(column.ColumnName = "qFundCode", FundCode, fee(column))})
+                Next
+                Insert("BoAAAFeeAccrualSdf", values.ToArray())
+            Next
         End Sub
 
         Public Function AutoWrapFeeBalSetOff() As Boolean Implements ISDFAccoutingService.AutoWrapFeeBalSetOff

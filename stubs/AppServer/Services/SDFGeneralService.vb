@@ -15,6 +15,8 @@ Namespace Services
         End Function
 
         Public Sub Email_RefreshEmailStatus(ByVal FundCode As String, ByVal ReportType As String, ByVal DtStart As Date, ByVal AddTicks As Date) Implements ISDFGeneralService.Email_RefreshEmailStatus
+            ' Plain stand-in: the delivery status of the e-mails sent is read from the mail server, an outside
+            ' system that is not here; the statuses stored stay.
         End Sub
 
         Public Function Get_BudgetDataByID(ByVal qBudgetCode As String, ByVal Year As String, ByVal GroupTitle As String, ByVal Currency As String, ByVal qAssetClass As String) As dsSDFGeneral._BudgetDataTable Implements ISDFGeneralService.Get_BudgetDataByID

@@ -51,6 +51,9 @@ Namespace Services
         End Function
 
         Public Sub ExecuteIntegrationFunction(ByVal functionName As String) Implements ISecurityService.ExecuteIntegrationFunction
+            ' Plain stand-in: the integration queue is sent to an outside system that is not here. Its audit
+            ' log row says which function was asked and that nothing was sent.
+            Insert("aaAAAAuditLog", "ActionType", "INTEGRATION", "Module", functionName, "TableName", "API", "StatementValues", functionName & ": no outside system, nothing sent", "U_ID", "", "ActionDate", Date.Now)
         End Sub
 
         Public Function User_Role_ReportPermission_GetData(ByVal qRoleID As String) As dsClSecurity._User_Role_ReportPermission_GetDataDataTable Implements ISecurityService.User_Role_ReportPermission_GetData
@@ -69,6 +72,8 @@ Namespace Services
         End Function
 
         Public Sub User_Role_ReportPermission_RefreshData() Implements ISecurityService.User_Role_ReportPermission_RefreshData
+            ' Plain stand-in: the real server rebuilds its report permission tree (_RptPermissionNode) from
+            ' its own report tables; the stored tree stays as it is.
         End Sub
 
         Public Sub User_Role_ReportPermission_Update(ByVal dt As DataTable) Implements ISecurityService.User_Role_ReportPermission_Update

@@ -31,6 +31,10 @@ Namespace Services
         End Sub
 
         Public Sub DeleteUnDeclareCorpEvt(ByVal data As String) Implements ITransactionService.DeleteUnDeclareCorpEvt
+            ' The undeclared announcements of the event IDs given ("ID1|ID2|...").
+            For Each evtID As String In If(data, "").Split("|"c).Where(Function(id) id.Trim() <> "")
+                Delete("BoEqtEvtDecTmp", "qEvtID", evtID.Trim())
+            Next
         End Sub
 
         Public Function EqtDeal(ByVal DeleteFlag As Integer, ByVal qTrnCode As String, ByVal qEventTrxID As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal qCPCode As String, ByVal CustodianCode As String, ByVal UnitFaceValue As Double, ByVal TranPrice As Double, ByVal WSPrice As Double, ByVal WSProfit As Double, ByVal WSSettledValue As Double, ByVal SCGrossProceed As Double, ByVal SCNetProceed As Double, ByVal MarriedDeal As String, ByVal TradeDate As Date, ByVal PayDate As Date, ByVal AccDate As Date, ByVal BrokerageFee As Double, ByVal ClearingFee As Double, ByVal StampDuty As Double, ByVal OtherFee As Double, ByVal VAT As Double, ByVal VATF As Double, ByVal SalesTax As Double, ByVal TransactionLevy As Double, ByVal GSTRevCharge As Double, ByVal CustodianFeeCC As Double, ByVal SettCurrency As String, ByVal ExchgRateSF As Double, ByVal Status As String, ByRef ErrKey As String, ByVal qMasterID As String) As Boolean Implements ITransactionService.EqtDeal
@@ -41,6 +45,8 @@ Namespace Services
         End Function
 
         Public Sub ExecuteSBLMaturity(ByVal DtRecallDate As Date, ByVal DtSettleDate As Date, ByVal ParcelID As String, ByVal RecallQty As Double, ByVal RecallReturn As Integer) Implements ITransactionService.ExecuteSBLMaturity
+            ' Plain stand-in: recalling or returning units of a lending parcel (with its fees and interest
+            ' to the day) is the real server's own SBL maturity processing, whose rules are not here.
         End Sub
 
         Public Sub GenerateCorpEvt(ByVal arg0 As Boolean, ByVal ExDate As Date, ByVal EvtID As String, ByVal Cycle As Integer, ByRef MsgReturn As String, ByVal Curr As String) Implements ITransactionService.GenerateCorpEvt
@@ -57,6 +63,8 @@ Namespace Services
         End Function
 
         Public Sub GetAMLTransactionMonitoring(ByVal vDate As Date, ByVal vTotalNoOfRecord As Integer) Implements ITransactionService.GetAMLTransactionMonitoring
+            ' Plain stand-in: the potential AML breaches are found by the real server's monitoring rules,
+            ' which are not here; none is generated, and the count the screen shows is 0.
         End Sub
 
         Public Function GetBoAAAPositionTrn_SBL_Outstanding(ByVal GetBoBizDate As Date, ByVal SecCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetBoAAAPositionTrn_SBL_Outstanding
@@ -283,6 +291,8 @@ Namespace Services
         End Function
 
         Public Sub RollSBLMaturityInterest() Implements ITransactionService.RollSBLMaturityInterest
+            ' Plain stand-in: rolling the interest of maturing SBL parcels is the real server's own
+            ' end-of-day processing, whose rules are not here.
         End Sub
 
         Public Sub SaveFoTradingLossTrn(ByVal SaveValue As DsProRskMo.FoAAATradingLostTrnDataTable) Implements ITransactionService.SaveFoTradingLossTrn
@@ -290,6 +300,18 @@ Namespace Services
         End Sub
 
         Public Sub SaveToTmpCorpEvtTable(ByVal CoprEvt As DataTable, ByVal EvtID As String, ByVal Stock As String, ByVal TranCode As String, ByVal ExDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal RegistrationMoney As String) Implements ITransactionService.SaveToTmpCorpEvtTable
+            ' The corporate event's rows as declared (the screen's after-event grid) are kept in the
+            ' temporary table, each with the event, stock, transaction code, dates and registration money.
+            Delete("TmpCorpEvt", "qEvtID", EvtID)
+            If CoprEvt Is Nothing Then Return
+            For Each row As DataRow In CoprEvt.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
+                Dim values As New List(Of Object) From {"qEvtID", EvtID, "qStockCode", Stock, "qTrnCode", TranCode, "ExDate", ExDate, "AccDate", AccDate, "SettleDate", SettleDate, "RegistrationMoney", RegistrationMoney}
+                For Each column As DataColumn In CoprEvt.Columns
+                    If Not values.Contains(column.ColumnName) Then values.AddRange({column.ColumnName, row(column)})
+                Next
+                Insert("TmpCorpEvt", values.ToArray())
+            Next
         End Sub
 
         Public Function SBLDeal(ByVal arg0 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal UnitFaceValue As Double, ByVal CP As String, ByVal LendingFeeRate As String, ByVal arg9 As String, ByVal SettleDate As Date) As Boolean Implements ITransactionService.SBLDeal
@@ -386,6 +408,8 @@ Namespace Services
         End Function
 
         Public Sub ValidateXenosImportData(ByVal DT As DsProGenFo.FoAAATransactionTrnDataTable, ByVal arg1 As Boolean) Implements ITransactionService.ValidateXenosImportData
+            ' Plain stand-in: the transactions imported from Xenos are checked by the real server's own
+            ' rules for that outside feed, which are not here.
         End Sub
 
         Public Function GetXenosSchedulerException() As dsSDFGeneral.aaAAAAuditLogDataTable Implements ITransactionService.GetXenosSchedulerException

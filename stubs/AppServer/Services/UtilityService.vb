@@ -80,6 +80,8 @@ Namespace Services
         End Function
 
         Public Sub PerformEncryptionDecryption(ByVal mode As Integer) Implements IUtilityService.PerformEncryptionDecryption
+            ' Plain stand-in: encrypting (0) or decrypting (1) the data the real server keeps encrypted is its
+            ' own conversion of its database, which is not here.
         End Sub
 
         Public Function GetGlobalCurrency() As String Implements IUtilityService.GetGlobalCurrency
