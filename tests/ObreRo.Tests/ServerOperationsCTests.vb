@@ -86,4 +86,130 @@ Public Class ServerOperationsCTests
         Assert.Equal("P", CStr(listed.Select("AccPolicyNo = '" & lonely & "'").Single()("Status")))
     End Sub
 
+    ' EQUITY > Corporate Event Declaration > announcements: the ones ticked are deleted and the list
+    ' read again no longer has them.
+    <Fact>
+    Public Sub UndeclaredAnnouncementTickedIsDeletedFromTheList()
+        SignIn()
+        Dim ticked As String = Unique("ANN"), kept As String = Unique("ANN")
+        For Each id As String In {ticked, kept}
+            AppServer.Store.Insert("BoEqtEvtDecTmp", "qEvtID", id, "qStockCode", "1155", "ExDate", Date.Today, "DeclareDate", Date.Today, "PayDate", Date.Today, "Description", "Interim dividend")
+        Next
+        Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
+        Dim uc As New ObreRo.UcRPCorpEvtDeclaration
+        OpenTab(uc, "Corporate Event Declaration Screen", Sub()
+                                                              WhenShown(Of ObreRo.FormUnDeclareCorpEvt)(
+                                                                  Sub(window)
+                                                                      Dim grid = Find(Of GridControl)(window, "GridUnDecCorpEvt")
+                                                                      before = ListedIn(grid, "qEvtID")
+                                                                      ' the user's tick in the Delete column
+                                                                      CType(grid.DataSource, DataTable).Select("qEvtID = '" & ticked & "'").Single()("Delete") = True
+                                                                      Answers.Enqueue(DialogResult.OK)
+                                                                      Press(window, "BtnCorpDelete")
+                                                                      after = ListedIn(grid, "qEvtID")
+                                                                  End Sub)
+                                                              Press(uc, "BtnAnn")
+                                                          End Sub)
+        Assert.Contains(ticked, before)
+        Assert.DoesNotContain(ticked, after)
+        Assert.Contains(kept, after)
+    End Sub
+
+    ' UTF > UTF Entry: a pending order cancelled from the order list is stored as cancelled.
+    <Fact>
+    Public Sub UtfEntryPendingOrderCancelledIsStoredCancelled()
+        SignIn()
+        Dim id As String = Unique("UTFC")
+        AppServer.Store.Insert("FoUTFPositionTrn", "qUTFTrnID", id, "qFundCode", "FUND01", "qStockCode", "UTF5MMF", "qTrnCode", "UP", "TradeDate", Date.Today, "ValueDate", Date.Today,
+                               "GrossProceed", 100, "TranUnit", 0, "Uploaded", "N")
+        Dim uc As New ObreRo.UcUTFEntry()
+        OpenTab(uc, "UTF Entry", Sub()
+                                     Dim grid = Find(Of GridControl)(uc, "gcOrderList")
+                                     CType(grid.MainView, GridView).FocusedRowHandle = ListedIn(grid, "qUTFTrnID").IndexOf(id)
+                                     Answers.Enqueue(DialogResult.Yes)
+                                     ' the Cancel button of the focused row, as the grid raises its click
+                                     GetType(DevExpress.XtraEditors.Repository.RepositoryItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.RPBtnDelete, {uc.RPBtnDelete, EventArgs.Empty})
+                                 End Sub)
+        Assert.Contains(id & " Cancelled.", Messages)
+        Assert.Equal("C", CStr(AppServer.Store.Table("FoUTFPositionTrn").Select("qUTFTrnID = '" & id & "'").Single()("Uploaded")))
+    End Sub
+
+    ' EQUITY > Order (multi fund) > Pool Order > Withdrawal: a full withdrawal of a fund sells all its
+    ' holdings, and the pool's order summary lists the sells.
+    <Fact>
+    Public Sub FullWithdrawalOfAFundListsItsHoldingsSoldInThePoolOrders()
+        SignIn()
+        Dim fund As String = Unique("WF"), stock As String = Unique("WS")
+        AppServer.Store.Insert("PoolRTCFundView", "qFundCode", fund, "qStockCode", stock, "UnitFaceValue", 1000, "PriceCurr", 2.5)
+        Dim summary As DataTable = Nothing
+        Dim uc As New ObreRo.UcRSOrderMultiFund
+        OpenTab(uc, "Order", Sub()
+                                 WhenShown(Of ObreRo.FormRSPoolOrder)(
+                                     Sub(pool)
+                                         WhenShown(Of ObreRo.FormRSFundWithdrawal)(
+                                             Sub(withdrawal)
+                                                 Find(Of FendarenControls.FendarenLookUpEdit)(withdrawal, "CmbFundCode").SetMyValue(fund)
+                                                 Press(withdrawal, "BtnWithdraw")
+                                             End Sub)
+                                         Press(pool, "BtnWithdrawal")
+                                         summary = CType(Find(Of GridControl)(pool, "GridOrderSummary").DataSource, DataTable).Copy()
+                                     End Sub)
+                                 ' the pool orders are reached in the strategy trading mode
+                                 Find(Of ComboBoxEdit)(uc, "CmbTradingMode").SelectedIndex = 2
+                                 Press(uc, "BtnStrategy")
+                             End Sub)
+        Assert.Contains("Withdrawal Order(s) Generated.", Messages)
+        Dim sold As DataRow = summary.Select("qStockCode = '" & stock & "'").Single()
+        Assert.Equal("Sell", CStr(sold("TranType")))
+        Assert.Equal(1000D, CDec(sold("OrderQty")))
+        Assert.Equal(2500D, CDec(sold("GrossProceed")))
+    End Sub
+
+    ' CASH > Capital Transaction: an injection's sales charge is its amount at the charge rate.
+    <Fact>
+    Public Sub CapitalInjectionShowsItsSalesChargeAtTheRate()
+        SignIn()
+        Dim uc As New ObreRo.UcRPCashCapitalTrn
+        Dim charge As Object = Nothing
+        OpenTab(uc, "Capital Transaction", Sub()
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCurrencyCode").SetMyValue("CAP*MYR")
+                                               Find(Of RadioGroup)(uc, "rgType").SelectedIndex = 0
+                                               Find(Of CalcEdit)(uc, "txtSalesChargeRate").EditValue = 0.05
+                                               Find(Of TextEdit)(uc, "txtTrAmount").Text = "10000"
+                                               charge = Find(Of TextEdit)(uc, "txtSalesCharge").EditValue
+                                           End Sub)
+        Assert.Equal(500D, CDec(charge))
+    End Sub
+
+    ' AGENCY > Agent's Covenant > details: an agent removed from the covenant is gone from its agents.
+    <Fact>
+    Public Sub CovenantAgentDeletedIsGoneFromTheCovenantsAgents()
+        SignIn()
+        Dim code As String = Unique("COV"), agent As String = Unique("AG")
+        AppServer.Store.Insert("Lod_Covenants", "CovenantCode", code, "CovBusinessCode", "", "ContractId", "", "CovenantSignedDate", Date.Today, "CovenantEffectiveFrom", Date.Today,
+                               "Branch", "Penang", "Deleted", False, "LastKeyInBy", "admin", "LastKeyInDate", Date.Today)
+        For Each mapped As String In {agent, "AGT01"}
+            AppServer.Store.Insert("Lod_CovenantsAdvisorRefMapping", "CovenantCode", code, "AgentCode", mapped)
+        Next
+        Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
+        Dim uc As New ObreRo.UcRAGLodCovenant
+        OpenTab(uc, "Agent's Covenant", Sub()
+                                            WhenShown(Of ObreRo.FormRAGLodCovenantDetails)(
+                                                Sub(details)
+                                                    Dim grid = Find(Of GridControl)(details, "GridControlAgent")
+                                                    before = ListedIn(grid, "AgentCode")
+                                                    CType(grid.MainView, GridView).FocusedRowHandle = before.IndexOf(agent)
+                                                    Answers.Enqueue(DialogResult.Yes)
+                                                    details.btnAgentDelete.PerformClick()
+                                                    after = ListedIn(grid, "AgentCode")
+                                                End Sub)
+                                            Dim covenants = Find(Of GridControl)(uc, "Grid_Data")
+                                            CType(covenants.MainView, GridView).FocusedRowHandle = ListedIn(covenants, "CovenantCode").IndexOf(code)
+                                            Find(Of ToolStrip)(uc, "ToolStrip1").Items("BtnEdit").PerformClick()
+                                        End Sub)
+        Assert.Equal({"AGT01", agent}.OrderBy(Function(x) x), before.OrderBy(Function(x) x))
+        Assert.Equal({"AGT01"}, after)
+    End Sub
+
 End Class

@@ -7,6 +7,9 @@ Namespace Services
         Implements IRadarStockService
 
         Public Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal arg4 As Boolean) Implements IRadarStockService.AddRTCOrder
+            ' One order of the fund in the stock (a negative quantity sells) at the price given; arg4 marks a
+            ' withdrawal order.
+            AddPoolOrder(FundCode, qStockCode, UnitFaceValue, PriceCurr, arg4)
         End Sub
 
         Public Function CheckExistStrategyOrder() As Boolean Implements IRadarStockService.CheckExistStrategyOrder
@@ -68,18 +71,74 @@ Namespace Services
         End Sub
 
         Public Sub DeleteStrategyOrders() Implements IRadarStockService.DeleteStrategyOrders
+            ' The orders generated for the strategies (all but the withdrawal orders).
+            DeletePoolOrders(Function(order) Not Same(order("Withdrawal"), True))
         End Sub
 
         Public Sub DeleteWithdrawalOrders(ByVal FundCode As String) Implements IRadarStockService.DeleteWithdrawalOrders
+            ' The fund's withdrawal orders.
+            DeletePoolOrders(Function(order) Same(order("Withdrawal"), True) AndAlso Same(order("qFundCode"), FundCode))
         End Sub
 
         Public Sub GenerateAdhocBuyOrder(ByVal DTFundListWithCash As DsProEqtFo.GenFundListWithCashAvailableDataTable, ByVal Sec As String, ByVal Quantity As String, ByVal nPerFund As Double, ByVal LastPrice As String) Implements IRadarStockService.GenerateAdhocBuyOrder
+            ' The quantity is bought for the funds listed in proportion to their cash available (all of it
+            ' for a single fund), at the last price.
+            Dim cash As Decimal = DTFundListWithCash.Rows.Cast(Of DataRow).Sum(Function(r) CDec(Val(Text(r("CashAvailable")))))
+            Dim total As Double = 0, price As Double = 0
+            Double.TryParse(Quantity, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, total)
+            Double.TryParse(LastPrice, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, price)
+            If cash = 0 Then Return
+            For Each fund As DataRow In DTFundListWithCash.Rows
+                AddPoolOrder(Text(fund("qFundCode")), Sec, total * Val(Text(fund("CashAvailable"))) / CDbl(cash), price, False)
+            Next
         End Sub
 
         Public Sub GenerateAdhocSellOrder(ByVal ChkCmbStrategy As String, ByVal StockCode As String, ByVal SellQtyAmt As Double, ByVal SellQty As Double) Implements IRadarStockService.GenerateAdhocSellOrder
+            ' Each fund holding the stock sells the same share (SellQty) of its units, at its holding's price.
+            For Each holding As DataRow In Listing("PoolRTCFundView", "qStockCode", StockCode).Rows
+                AddPoolOrder(Text(holding("qFundCode")), StockCode, -SellQty * Val(Text(holding("UnitFaceValue"))), Val(Text(holding("PriceCurr"))), False)
+            Next
+        End Sub
+
+        ''' <summary>Adds a pool order of the fund in the stock (a negative quantity sells) to the orders
+        ''' listed by stock (RTCOrderList) and sums the stock's orders again (PoolOrderSummary).</summary>
+        Private Shared Sub AddPoolOrder(ByVal fundCode As String, ByVal stockCode As String, ByVal quantity As Double, ByVal price As Double, ByVal withdrawal As Boolean)
+            If quantity = 0 Then Return
+            Insert("RTCOrderList", "qFundCode", fundCode, "FundName", Desc("FundName", "aaAAAFundSdf", "qFundCode", fundCode), "qStockCode", stockCode, "TranType", If(quantity < 0, "Sell", "Buy"),
+                   "OrderQty", Math.Abs(quantity), "OrderPrice", price, "OrderMV", Math.Abs(quantity * price), "Withdrawal", withdrawal)
+            SumPoolOrders(stockCode)
+        End Sub
+
+        ''' <summary>Removes the pool orders the condition picks and sums their stocks' orders again.</summary>
+        Private Shared Sub DeletePoolOrders(ByVal picked As Func(Of DataRow, Boolean))
+            Dim orders As DataTable = Table("RTCOrderList")
+            If Not orders.Columns.Contains("Withdrawal") Then Return
+            Dim removed As DataRow() = orders.Select().Where(picked).ToArray()
+            Dim stocks As String() = removed.Select(Function(r) Text(r("qStockCode"))).Distinct().ToArray()
+            For Each order As DataRow In removed
+                orders.Rows.Remove(order)
+            Next
+            For Each stockCode As String In stocks
+                SumPoolOrders(stockCode)
+            Next
+        End Sub
+
+        ''' <summary>The pool's order summary of the stock: per buy or sell, the count, quantity, proceeds and average price of its orders.</summary>
+        Private Shared Sub SumPoolOrders(ByVal stockCode As String)
+            Delete("PoolOrderSummary", "qStockCode", stockCode)
+            For Each side In Table("RTCOrderList").Select().Where(Function(r) Same(r("qStockCode"), stockCode)).GroupBy(Function(r) Text(r("TranType")))
+                Dim quantity As Decimal = side.Sum(Function(r) CDec(ToType(r("OrderQty"), GetType(Decimal))))
+                Dim proceed As Decimal = side.Sum(Function(r) CDec(ToType(r("OrderMV"), GetType(Decimal))))
+                Insert("PoolOrderSummary", "TranType", side.Key, "qStockCode", stockCode, "StockName", Desc("StockName", "aaAAASecuritySdf", "qStockCode", stockCode), "RecCount", side.Count().ToString(),
+                       "OrderQty", quantity, "GrossProceed", proceed, "OrderPrice", If(quantity = 0, 0D, Math.Round(proceed / quantity, 6)))
+            Next
         End Sub
 
         Public Sub GenerateFullWithdrawalOrders(ByVal FundCode As String) Implements IRadarStockService.GenerateFullWithdrawalOrders
+            ' The fund sells all its holdings, each at its price: withdrawal orders.
+            For Each holding As DataRow In Listing("PoolRTCFundView", "qFundCode", FundCode).Rows
+                AddPoolOrder(FundCode, Text(holding("qStockCode")), -Val(Text(holding("UnitFaceValue"))), Val(Text(holding("PriceCurr"))), True)
+            Next
         End Sub
 
         Public Function GenFundListWithCashAvailable(ByVal ChkCmbStrategy As String, ByVal Sec As String) As DsProEqtFo.GenFundListWithCashAvailableDataTable Implements IRadarStockService.GenFundListWithCashAvailable
