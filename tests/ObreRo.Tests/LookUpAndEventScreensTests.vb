@@ -48,11 +48,10 @@ Public Class LookUpAndEventScreensTests
         Assert.Empty(Messages)
     End Sub
 
-    ' PORTFOLIO > Fund Expenses Payment: the fund look-up fills from the fund table, while the
-    ' expense type look-up names a code table the server does not hold (EXPENSESTYPE): its list
-    ' stays empty and no error is shown.
+    ' PORTFOLIO > Fund Expenses Payment: the fund look-up fills from the fund table, and the
+    ' expense type look-up from the expense payment types (EXPENSESTYPE).
     <Fact>
-    Public Sub FundExpensesPaymentLeavesTheLookUpOfAnUnknownCodeTableEmpty()
+    Public Sub FundExpensesPaymentListsTheFundsAndTheExpenseTypes()
         SignIn()
         Dim uc As New UcRPFundExpensesPayment
         OpenTab(uc, "Fund Expenses Payment", Sub()
@@ -61,9 +60,7 @@ Public Class LookUpAndEventScreensTests
                                                  Assert.Contains("FUND05", Listed(fund, "qFundCode"))
                                                  Dim expenseType As FendarenLookUpEdit = Find(Of FendarenLookUpEdit)(uc, "cmbExpType")
                                                  PressListButton(expenseType, ButtonPredefines.Combo)
-                                                 Assert.NotNull(expenseType.Properties.DataSource)
-                                                 Assert.Empty(Listed(expenseType, "Code"))
-                                                 Assert.Null(expenseType.EditValue)
+                                                 Assert.Contains("EXPTYP02", Listed(expenseType, "qExpType"))
                                              End Sub)
         Assert.Empty(Messages)
     End Sub

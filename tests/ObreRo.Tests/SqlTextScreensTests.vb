@@ -120,15 +120,25 @@ Public Class SqlTextScreensTests
         Next
         Dim form As New FormRadarStockDealingInstruction
         Dim managers As DataTable = Nothing, brokers As DataTable = Nothing
-        OpenDialog(form, Sub()
-                             PickFromList(form, "CmbManagerCode", manager)
-                             managers = CType(form.CmbManagerCode.Properties.DataSource, DataTable)
-                             PickFromList(form, "CmbCounterParty", broker)
-                             brokers = CType(form.CmbCounterParty.Properties.DataSource, DataTable)
-                         End Sub)
-        Dim positions As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Rows.Cast(Of DataRow).ToArray()
-        Assert.Equal(positions.Select(Function(r) Convert.ToString(r("qManagerCode"))).Distinct().OrderBy(Function(c) c), managers.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qManagerCode"))).OrderBy(Function(c) c))
-        Assert.Equal(positions.Select(Function(r) Convert.ToString(r("qCPCode"))).Distinct().OrderBy(Function(c) c), brokers.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qCPCode"))).OrderBy(Function(c) c))
+        Dim managerCodes, brokerCodes As List(Of String)
+        Try
+            OpenDialog(form, Sub()
+                                 PickFromList(form, "CmbManagerCode", manager)
+                                 managers = CType(form.CmbManagerCode.Properties.DataSource, DataTable)
+                                 PickFromList(form, "CmbCounterParty", broker)
+                                 brokers = CType(form.CmbCounterParty.Properties.DataSource, DataTable)
+                             End Sub)
+            Dim positions As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Rows.Cast(Of DataRow).ToArray()
+            managerCodes = positions.Select(Function(r) Convert.ToString(r("qManagerCode"))).Distinct().OrderBy(Function(c) c).ToList()
+            brokerCodes = positions.Select(Function(r) Convert.ToString(r("qCPCode"))).Distinct().OrderBy(Function(c) c).ToList()
+        Finally
+            ' the positions of this test would be orders of stock 5225 to the equity order screens
+            For Each row As DataRow In AppServer.Store.Table("FoEqtPositionTrn").Select("qManagerCode = '" & manager & "'")
+                row.Table.Rows.Remove(row)
+            Next
+        End Try
+        Assert.Equal(managerCodes, managers.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qManagerCode"))).OrderBy(Function(c) c))
+        Assert.Equal(brokerCodes, brokers.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qCPCode"))).OrderBy(Function(c) c))
         Assert.Equal("Lists Manager", managers.Select("qManagerCode = '" & manager & "'").Single()("ManagerName"))
         Assert.Equal("Lists Broker", brokers.Select("qCPCode = '" & broker & "'").Single()("CPName"))
     End Sub
