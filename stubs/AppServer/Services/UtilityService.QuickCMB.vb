@@ -12,8 +12,8 @@ Namespace Services
         ''' criteria, table "QuickCMBColumn" the fields the look-up shows and their captions. v_sKey
         ''' is a LIKE pattern on the code or the name ("%%" for all; a trailing "%" is implied).
         ''' v_sCriteria is the parent value where the code table has a ParamField (the country of
-        ''' STATESDF), else a condition on the table's columns; a part of it the store can't evaluate
-        ''' (a sub-query, a GROUP BY) is left out. An unknown code answers no rows.
+        ''' STATESDF; "%%" for any), else a condition on the table's columns; a part of it the store
+        ''' can't evaluate (a sub-query, a GROUP BY) is left out. An unknown code answers no rows.
         ''' </summary>
         Public Function QuickCMB(ByVal v_sTable As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sCol As String) As DataSet Implements IUtilityService.QuickCMB
             Dim DS As New DataSet("QuickCMB")
@@ -44,7 +44,8 @@ Namespace Services
             If drDef("BaseCriteria").ToString <> "" Then lstFilter.Add(drDef("BaseCriteria").ToString)
             If v_sCriteria <> "" Then
                 If drDef("ParamField").ToString <> "" Then
-                    lstFilter.Add(drDef("ParamField").ToString & " = '" & Replace(v_sCriteria, "'", "''") & "'")
+                    ' A parent value of only "%" (any) filters nothing.
+                    If v_sCriteria.Trim("%"c) <> "" Then lstFilter.Add(drDef("ParamField").ToString & " = '" & Replace(v_sCriteria, "'", "''") & "'")
                 Else
                     Dim sCriteria As String = StoreCriteria(v_sCriteria)
                     If sCriteria <> "" Then lstFilter.Add(sCriteria)
