@@ -228,7 +228,16 @@ Partial Module ModClientUtility
                 RepLookUp.DisplayMember = arrField(o_iDispMemberCol)
                 RepLookUp.DataSource = DS.Tables("QuickCMB")
             Else
-                SetCMB(v_ObjCMB, DS.Tables("QuickCMB"), String.Join("|", arrCol), String.Join("|", arrColName), ov_sWidth, o_iValMemberCol, o_iDispMemberCol)
+                ' The list is bound as the service's look-up table, whose rows the screens read by
+                ' index from the editor's data source (DataSource(ItemIndex)("qCPCode")).
+                Dim DTList As New FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
+                For Each DCSource As DataColumn In DS.Tables("QuickCMB").Columns
+                    DTList.Columns.Add(DCSource.ColumnName, DCSource.DataType)
+                Next
+                For Each DRSource As DataRow In DS.Tables("QuickCMB").Rows
+                    DTList.Rows.Add(DRSource.ItemArray)
+                Next
+                SetCMB(v_ObjCMB, DTList, String.Join("|", arrCol), String.Join("|", arrColName), ov_sWidth, o_iValMemberCol, o_iDispMemberCol)
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

@@ -445,7 +445,14 @@ Public Class ScreensOfPiece9Tests
                     Find(Of DateEdit)(UCBook, "dtpValueDate").EditValue = New Date(2031, 6, 10)
                     listedBefore = Find(Of LabelControl)(UCBook, "LblProceesed").Text & " " & Find(Of LabelControl)(UCBook, "LblUnprocessed").Text
                     ' While the end of day integration runs, nothing is booked.
-                    Press(UCBook, "BtnProcess")
+                    Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'EODCompleted_OP_UW'")(0)
+                    Dim before As Object = setting("S_Value")
+                    setting("S_Value") = "False"
+                    Try
+                        Press(UCBook, "BtnProcess")
+                    Finally
+                        setting("S_Value") = before
+                    End Try
                     refused = Messages.ToArray()
                     WithEndOfDayCompleted(Sub()
                                               Answers.Enqueue(DialogResult.Yes)

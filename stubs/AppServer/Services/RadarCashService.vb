@@ -219,7 +219,8 @@ Namespace Services
         End Function
 
         Public Function GetFoCshPositionTrnTranApproval(ByVal CAClass As String, ByVal DtBizDate As Date) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetFoCshPositionTrnTranApproval
-            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable)
+            ' The cash deals traded on the business date, for the approvers to see.
+            Return FilteredBetween(New DsProCshFo.FoCshPositionTrnDataTable, "TradeDate", DtBizDate, DtBizDate)
         End Function
 
         Public Function GetFoCshProposeTrnByCshTrnID(ByVal qCshTrnID As String) As DsProCshFo.FoCshProposeTrnDataTable Implements IRadarCashService.GetFoCshProposeTrnByCshTrnID

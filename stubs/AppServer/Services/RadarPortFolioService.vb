@@ -230,7 +230,8 @@ Namespace Services
         End Function
 
         Public Function GetExpPaymentByFundNExpNDateNUploaded(ByVal FundObjID As String, ByVal ExpType As String, ByVal SubmissionDate As Date, ByVal SubmissionEndDate As Date, ByVal Status As String) As DsProGenGST.BoAAAExpPaymentTrnDataTable Implements IRadarPortFolioService.GetExpPaymentByFundNExpNDateNUploaded
-            Return ListRows(New DsProGenGST.BoAAAExpPaymentTrnDataTable)
+            ' The fund's payments of the expense type paid within the dates, in the upload status given ("%%" any).
+            Return FilteredBetween(New DsProGenGST.BoAAAExpPaymentTrnDataTable, "PaymentDate", SubmissionDate, SubmissionEndDate, "qFundCode", KeyOrAll(FundObjID), "qExpType", KeyOrAll(ExpType), "UploadFlag", KeyOrAll(Status))
         End Function
 
         Public Function GetFoAAAInstructionTrn() As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrn

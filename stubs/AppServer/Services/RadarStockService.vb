@@ -405,7 +405,7 @@ Namespace Services
             For Each column As DataColumn In stored.Columns
                 result.Columns.Add(column.ColumnName, If(figures.Contains(column.ColumnName), GetType(Double), column.DataType))
             Next
-            For Each column As String In {"FundName", "FundCurrency", "Remark", "FXCurrency", "MarriedDeal"}
+            For Each column As String In {"FundName", "FundCurrency", "Remark", "FXCurrency", "MarriedDeal", "OmnibusGrp"}
                 If Not result.Columns.Contains(column) Then result.Columns.Add(column, GetType(String))
             Next
             For Each column As String In figures
@@ -422,6 +422,8 @@ Namespace Services
                 Dim fundCode As String = Text(row("qFundCode"))
                 row("FundName") = Find("FundName", "aaAAAFundSdf", "qFundCode", fundCode)
                 row("FundCurrency") = Find("FundCurrency", "aaAAAFundSdf", "qFundCode", fundCode)
+                ' The fund's omnibus group (a group of type OMNIBUS it is assigned to), "N/A" when it has none.
+                If IsDBNull(row("OmnibusGrp")) Then row("OmnibusGrp") = If(Table("aaAAAFundGrpAssignSdf").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).Select(Function(r) Text(r("qFundGrpCode"))).FirstOrDefault(Function(g) Same(Find("FundGrpType", "aaAAAFundGrpSdf", "qFundGrpCode", g), "OMNIBUS")), "N/A")
                 row("FundValue") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
                 row("ERate") = If(Num(row("ExchgRateSF")) = 0, 1, Num(row("ExchgRateSF")))
                 row("CurrentHolding") = SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", fundCode, "qStockCode", Text(row("qStockCode")))

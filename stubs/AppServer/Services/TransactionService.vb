@@ -144,7 +144,13 @@ Namespace Services
         End Function
 
         Public Function GetMstSBLByStock(ByVal SecCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements ITransactionService.GetMstSBLByStock
-            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qStockCode", KeyOrAll(SecCode))
+            ' The stock's SBL parcels: its positions of the SBL product that carry a parcel and a master ID.
+            Dim result As DsProGenBo.BoAAAPositionMstHstDataTable = ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qStockCode", KeyOrAll(SecCode), "qProductType", "SBL")
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) OrElse String.IsNullOrEmpty(If(Text(row("qMasterID")), "").Trim()) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetPosTrnForEditingScreen(ByVal TrnCode As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal PFCode As String, ByVal StockCode As String) As DataTable Implements ITransactionService.GetPosTrnForEditingScreen
