@@ -321,6 +321,15 @@ Namespace Services
         End Function
 
         Public Function GetLatestLimitEngine(ByVal BS As String, ByVal arg1 As String, ByVal OrderPrice As Double, ByVal Stock As String, ByVal DT As DataTable, ByVal SaveCheck As Boolean, ByVal arg6 As Boolean) As DataTable Implements IRadarStockService.GetLatestLimitEngine
+            ' Each fund's row gets the room left under the fund's limit for the stock as RuleMax, in
+            ' units at the order price (unlimited without a limit rule).
+            If Not DT.Columns.Contains("qFundCode") OrElse Not DT.Columns.Contains("RuleMax") Then Return DT
+            For Each row As DataRow In DT.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
+                Dim hasRule As Boolean, ruleMax As Double
+                Dim room As Double = AvailableLimit(Text(row("qFundCode")), Stock, 0, hasRule, ruleMax)
+                row("RuleMax") = If(hasRule AndAlso OrderPrice > 0, room / OrderPrice, room)
+            Next
             Return DT
         End Function
 
