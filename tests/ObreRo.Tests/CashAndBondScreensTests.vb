@@ -292,7 +292,7 @@ Public Class CashAndBondScreensTests
         SignIn()
         Dim uc As New ObreRo.UcRPCashCapitalTrn
         Dim remark As String = "S5A capital " & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim refused As String() = Nothing, rate As Decimal, listed As DataTable = Nothing
+        Dim refused As String() = Nothing, rate As Decimal, listed As DataTable = Nothing, currencies As List(Of String) = Nothing
         AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "PaymentEntityLoc", "PE5", "PaymentEntityFor", "PE5")
         OpenTab(uc, "Capital Transaction", Sub()
                                                Find(Of TextEdit)(uc, "txtTrAmount").Text = "10000"
@@ -301,7 +301,8 @@ Public Class CashAndBondScreensTests
                                                Messages.Clear()
                                                For Each leg In {New With {.Type = 0, .Amount = "10000"}, New With {.Type = 1, .Amount = "2500"}}
                                                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
-                                                   Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCurrencyCode").SetMyValue("CAP*MYR")
+                                                   PickFromList(uc, "cmbCurrencyCode", "CAP*MYR")
+                                                   currencies = CType(Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCurrencyCode").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qStockCode"))).ToList()
                                                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbBankCode").SetMyValue("MBB-CAP-05")
                                                    Find(Of RadioGroup)(uc, "rgType").SelectedIndex = leg.Type
                                                    Find(Of RadioGroup)(uc, "rgAccountType").SelectedIndex = leg.Type
@@ -315,6 +316,8 @@ Public Class CashAndBondScreensTests
                                                Press(uc, "btnSave")
                                            End Sub)
         Assert.Equal({ObreRo.MainMdl.MYLanguage.Str_ValidateFail}, refused)
+        ' The capital stocks the currency look-up offers.
+        Assert.Equal({"CAP*MYR", "CAP*USD"}, currencies)
         Assert.Equal({"10000 CAPT MBB-CAP-05", "-2500 INC MBB-CAP-05"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("UnitFaceValue")).ToString("0") & " " & CStr(r("AccType")) & " " & CStr(r("qBankAccNo"))).ToArray())
         Assert.Equal(Math.Round(10000D / rate, 2), CDec(listed.Rows(0)("FCGrossProceed")))
         Assert.Contains("2 " & ObreRo.MainMdl.MYLanguage.Str_RecordSaved, Messages)

@@ -55,6 +55,7 @@ Public Class LookUpAndEventScreensTests
     Public Sub FundExpensesPaymentLeavesTheLookUpOfAnUnknownCodeTableEmpty()
         SignIn()
         Dim uc As New UcRPFundExpensesPayment
+        Dim paid As List(Of String) = Nothing, statuses As List(Of String) = Nothing
         OpenTab(uc, "Fund Expenses Payment", Sub()
                                                  Dim fund As FendarenLookUpEdit = Find(Of FendarenLookUpEdit)(uc, "cmbFundCode")
                                                  PressListButton(fund, ButtonPredefines.Combo)
@@ -64,7 +65,17 @@ Public Class LookUpAndEventScreensTests
                                                  Assert.NotNull(expenseType.Properties.DataSource)
                                                  Assert.Empty(Listed(expenseType, "Code"))
                                                  Assert.Null(expenseType.EditValue)
+                                                 ' Search: the fund's payments paid within the dates, in any status, with their status.
+                                                 fund.EditValue = "FUND01"
+                                                 Find(Of DateEdit)(uc, "dtSubDate").DateTime = New Date(2026, 12, 1)
+                                                 Find(Of DateEdit)(uc, "dtSubEndDate").DateTime = New Date(2026, 12, 12)
+                                                 Press(uc, "btnSubSearch")
+                                                 Dim payments As GridControl = Find(Of GridControl)(uc, "GCExpPmtTrn")
+                                                 paid = ListedIn(payments, "qPaymentID")
+                                                 statuses = ListedIn(payments, "UploadStatus")
                                              End Sub)
+        Assert.Equal({"EXPJA0002"}, paid)
+        Assert.Equal({"Cancelled"}, statuses)
         Assert.Empty(Messages)
     End Sub
 

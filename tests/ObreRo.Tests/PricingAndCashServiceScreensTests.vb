@@ -363,6 +363,7 @@ Public Class PricingAndCashServiceScreensTests
         Dim uc As New UcRPTranApproval
         Dim pending As New List(Of String)
         Dim pendingAfter As New List(Of String)
+        Dim cashDeals As List(Of String) = Nothing
         Try
             OpenTab(uc, "Transaction Approval", Sub()
                                                     uc.DtBizDate.DateTime = New Date(2026, 12, 21)
@@ -383,6 +384,10 @@ Public Class PricingAndCashServiceScreensTests
                                                     For i As Integer = 0 To uc.GridViewTran.RowCount - 1
                                                         pendingAfter.Add(CStr(uc.GridViewTran.GetRowCellValue(i, "DealID")))
                                                     Next
+                                                    ' The cash deals traded on the date (class CSH).
+                                                    uc.DtBizDate.DateTime = New Date(2026, 1, 2)
+                                                    uc.CmbCAClass.SelectedIndex = 1
+                                                    cashDeals = ListedIn(uc.GridTran, "DealID")
                                                 End Sub)
         Finally
             AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "False")
@@ -391,6 +396,7 @@ Public Class PricingAndCashServiceScreensTests
         Assert.Contains("Dealer ID must be different with Approver ID", Messages)
         Assert.Contains(MainMdl.MYLanguage.Str_SuccessfullySaved, Messages)
         Assert.Equal(New String() {"JVH14A", "JVH14A"}, pendingAfter.ToArray())
+        Assert.Equal({"CSHTRN01"}, cashDeals)
         Dim journals As DataRow() = AppServer.Store.Table("BoAAAManualJournalTrn").Select("JournalID IN ('JVH14A', 'JVH14B')")
         Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
     End Sub

@@ -89,7 +89,8 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Press(oUC, "btnReverse")
                                                         Assert.Contains("End of day integration for OnePortfolio and BelbeTor is in process, cannot proceed at this time.", Messages)
 
-                                                        eodDone("S_Value") = "True"
+                                                        ' The sample company has completed its end of day.
+                                                        eodDone("S_Value") = eodBefore
                                                         ' Nothing selected: refused.
                                                         Answers.Enqueue(DialogResult.Yes)
                                                         Press(oUC, "btnReverse")
@@ -401,8 +402,12 @@ Public Class ScreensOfPiece3TransactionTests
                                                  Assert.Equal(0, deals.Rows.Count)
 
                                                  Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Purchase"
-                                                 Pick(oUC, "CmbFundCode", "FUND02")
-                                                 Pick(oUC, "CmbStockCode", "5347")
+                                                 ListAndPick(oUC, "CmbFundCode", "FUND02")
+                                                 ListAndPick(oUC, "CmbStockCode", "5347")
+                                                 ' Leaving the stock reads the fund's and the stock's rows of their lists.
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbStockCode"), {EventArgs.Empty})
+                                                 Assert.Empty(Messages)
+                                                 Assert.Equal("MYR", Convert.ToString(Find(Of TextEdit)(oUC, "TxtSettCurrency").EditValue))
                                                  Pick(oUC, "CmbBrokerCode", "BRK01")
                                                  Pick(oUC, "CmbCustodian", "CUST01")
                                                  Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue = 1000D

@@ -321,6 +321,11 @@ Public Class ScreensOfPiece4Tests
         SignIn()
         Dim screen As New UCRPEditStockCode
         OpenTab(screen, "Edit Stock Code", Sub()
+                                               ' A sample stock shows with its description and last update.
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(screen, "cmbStockCode").SetMyValue("1155")
+                                               Assert.Equal("Malayan Banking Berhad", Find(Of TextEdit)(screen, "txtStockName").Text)
+                                               Assert.Equal("admin", Find(Of TextEdit)(screen, "txtUpdateBy").Text)
+                                               Assert.Empty(Messages)
                                                Find(Of FendarenControls.FendarenLookUpEdit)(screen, "cmbStockCode").SetMyValue("4707")
                                                Assert.Equal("Nestle Malaysia Berhad", Find(Of TextEdit)(screen, "txtStockName").Text)
                                                Assert.Equal("EQT", Find(Of TextEdit)(screen, "txtProductType").Text)

@@ -369,6 +369,7 @@ Public Class ScreensOfPiece7Tests
         SignIn()
         Dim _uc As New ObreRo.UcRSBLHoldingView
         Dim all As List(Of String) = Nothing, ofFund As List(Of String) = Nothing, ofFundAndStock As List(Of String) = Nothing, ofStock As List(Of String) = Nothing
+        Dim approved As List(Of String) = Nothing
         Dim available As Decimal = 0
         OpenTab(_uc, "SBL Holding View", Sub()
                                              Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridData")
@@ -378,7 +379,8 @@ Public Class ScreensOfPiece7Tests
                                              fund.SetMyValue("FUND01")
                                              ofFund = ListedIn(grid, "qStockCode")
                                              available = CDec(CType(grid.DataSource, DataTable).Rows(0)("AvailableForLend"))
-                                             stock.SetMyValue("5347")
+                                             PickFromList(_uc, "cmbSecCode", "5347")
+                                             approved = CType(stock.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("VS_StockCode"))).ToList()
                                              ofFundAndStock = ListedIn(grid, "qStockCode")
                                              fund.SetMyValue("ALL")
                                              ofStock = ListedIn(grid, "qFundCode")
@@ -390,6 +392,8 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal(150000D, available)
         Assert.Empty(ofFundAndStock)
         Assert.Equal({"FUND02"}, ofStock)
+        ' The securities approved for lending, after the ALL row.
+        Assert.Equal({"ALL", "1155", "4707", "5347"}, approved)
     End Sub
 
     ' DERIVATIVE > Currency Forward / Linked Note / Dual Currency Investment and FOREX > Forex
@@ -514,8 +518,11 @@ Public Class ScreensOfPiece7Tests
     Public Sub RecallListsTheParcelsOfASecurityAndChecksTheTotal()
         SignIn()
         Dim stock As String = "R7" & Guid.NewGuid().ToString("N").Substring(0, 6)
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-1", "ParcelID", stock & "P1", "qFundCode", "FUND01", "qStockCode", stock, "UnitFaceValue", "-10000")
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-2", "ParcelID", stock & "P2", "qFundCode", "FUND02", "qStockCode", stock, "UnitFaceValue", "-5000")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-1", "ParcelID", stock & "P1", "qFundCode", "FUND01", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-10000")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-2", "ParcelID", stock & "P2", "qFundCode", "FUND02", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-5000")
+        ' The stock's equity holding and an SBL position with no parcel are no lendings to recall.
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-3", "ParcelID", stock & "P3", "qFundCode", "FUND01", "qStockCode", stock, "qProductType", "EQT", "UnitFaceValue", "30000")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-4", "qFundCode", "FUND03", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-2000")
         Dim _uc As New ObreRo.UcRSBLRecallTransaction
         Dim parcels As List(Of String) = Nothing, units As List(Of String) = Nothing, refused As String() = Nothing, cleared As Boolean = False
         OpenTab(_uc, "Recall | Return Transaction", Sub()

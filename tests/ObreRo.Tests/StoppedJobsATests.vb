@@ -1,0 +1,50 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+
+''' <summary>Jobs that stopped on the server stand-in's answers or its sample data, through their screens.</summary>
+Public Class StoppedJobsATests
+
+    ' EQUITY > Stock Allocation: the order group picked from the stock's order list is loaded with
+    ' its funds; the broker keyed in is taken for every fund (each has it on the stock's exchange),
+    ' and the allocation of the units done is saved to the orders.
+    <Fact>
+    Public Sub StockAllocationTakesTheBrokerForEveryFundAndSavesTheAllocation()
+        SignIn()
+        Dim stock As String = "SA" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim group As String = "GRP" & stock
+        AppServer.Store.Insert("aaAAASecuritySdf", "qStockCode", stock, "StockName", "Allocation test equity", "qProductType", "EQT", "StockCurrency", "MYR", "Exchange", "KLSE", "Inactive", "0")
+        AppServer.Store.Insert("aaEqtSecurityPdf", "qStockCode", stock, "qEqtLink", stock, "Exchange", "KLSE")
+        For Each order In {New With {.Fund = "FUND01", .Qty = "3000"}, New With {.Fund = "FUND02", .Qty = "2000"}}
+            AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", group & order.Fund, "qOrderID", "ORD" & stock & order.Fund, "qInstructionID", "N/A", "OrderGrpID", group, "qTrnCode", "SP", "qManagerCode", "MGR01", "qFundCode", order.Fund, "qStockCode", stock,
+                                   "SettCurrency", "MYR", "TradeDate", New Date(2026, 12, 10), "SettleDate", New Date(2026, 12, 14), "ValueDate", New Date(2026, 12, 14), "CustodianCode", "CUST01", "qCPCode", "BRK02", "MarriedDeal", "N", "MarriedBroRate", "0", "ExchgRateSF", "1", "OrderQty", order.Qty, "OrderPrice", "8.5", "OrderMV", CDbl(order.Qty) * 8.5, "OrderCost", CDbl(order.Qty) * 8.5,
+                                   "AlloQty", "0", "AlloPrice", "0", "OtherFee", "0", "Uploaded", "A", "OmgeoFlag", "M", "ErrDesc", "", "Remark", "Allocation test", "Inactive", "0")
+        Next
+        Dim uc As New ObreRo.UcRSAllocation
+        Dim loaded As List(Of String) = Nothing, groups As List(Of String) = Nothing
+        OpenTab(uc, "Allocation", Sub()
+                                          WhenShown(Of ObreRo.FormRadarStockOrderList)(Sub(list)
+                                                                                          Dim orders As GridControl = Find(Of GridControl)(list, "GridOrderList")
+                                                                                          Dim view As GridView = CType(orders.MainView, GridView)
+                                                                                          groups = Enumerable.Range(0, view.RowCount).Select(Function(i) CStr(view.GetRowCellValue(i, "OrderGrpID"))).ToList()
+                                                                                          view.FocusedRowHandle = groups.IndexOf(group)
+                                                                                          DoubleClickGrid(orders)
+                                                                                      End Sub)
+                                          Find(Of LookUpEdit)(uc, "CmbStock").EditValue = stock
+                                          Dim grid As GridControl = Find(Of GridControl)(uc, "GridOrderAllocation")
+                                          loaded = ListedIn(grid, "qFundCode")
+                                          Dim broker = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbBroker")
+                                          broker.SetMyValue("BRK02")
+                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(broker, {EventArgs.Empty})
+                                          Find(Of TextEdit)(uc, "TxtTotalUnitDone").Text = "5000"
+                                          Press(uc, "BtnRsAlloSave")
+                                      End Sub)
+        Assert.Equal({"FUND01", "FUND02"}, loaded.OrderBy(Function(f) f).ToArray())
+        Assert.DoesNotContain(Messages, Function(m) m.StartsWith(FendarenMultilingual.Class_EN_US.Str_InvalidBroker))
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_AllocationCompletedSuccessfully, Messages)
+        Dim saved As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = '" & group & "'", "qFundCode")
+        Assert.Equal({3000.0, 2000.0}, saved.Select(Function(r) CDbl(r("AlloQty"))).ToArray())
+        Assert.All(saved, Sub(r) Assert.Equal("BRK02", CStr(r("qCPCode"))))
+    End Sub
+
+End Class
