@@ -49,11 +49,13 @@ Public Class LookUpAndEventScreensTests
     End Sub
 
     ' PORTFOLIO > Fund Expenses Payment: the fund look-up fills from the fund table, and the
-    ' expense type look-up from the expense payment types (EXPENSESTYPE).
+    ' expense type look-up from the expense payment types (EXPENSESTYPE); Search lists the fund's
+    ' payments of the dates.
     <Fact>
     Public Sub FundExpensesPaymentListsTheFundsAndTheExpenseTypes()
         SignIn()
         Dim uc As New UcRPFundExpensesPayment
+        Dim paid As List(Of String) = Nothing, statuses As List(Of String) = Nothing
         OpenTab(uc, "Fund Expenses Payment", Sub()
                                                  Dim fund As FendarenLookUpEdit = Find(Of FendarenLookUpEdit)(uc, "cmbFundCode")
                                                  PressListButton(fund, ButtonPredefines.Combo)
@@ -61,7 +63,17 @@ Public Class LookUpAndEventScreensTests
                                                  Dim expenseType As FendarenLookUpEdit = Find(Of FendarenLookUpEdit)(uc, "cmbExpType")
                                                  PressListButton(expenseType, ButtonPredefines.Combo)
                                                  Assert.Contains("EXPTYP02", Listed(expenseType, "qExpType"))
+                                                 ' Search: the fund's payments paid within the dates, in any status, with their status.
+                                                 fund.EditValue = "FUND01"
+                                                 Find(Of DateEdit)(uc, "dtSubDate").DateTime = New Date(2026, 12, 1)
+                                                 Find(Of DateEdit)(uc, "dtSubEndDate").DateTime = New Date(2026, 12, 12)
+                                                 Press(uc, "btnSubSearch")
+                                                 Dim payments As GridControl = Find(Of GridControl)(uc, "GCExpPmtTrn")
+                                                 paid = ListedIn(payments, "qPaymentID")
+                                                 statuses = ListedIn(payments, "UploadStatus")
                                              End Sub)
+        Assert.Equal({"EXPJA0002"}, paid)
+        Assert.Equal({"Cancelled"}, statuses)
         Assert.Empty(Messages)
     End Sub
 
