@@ -80,7 +80,7 @@ Namespace RS_RadarBond
         <OperationContract()>
         Sub UpdateFoBndTrnbyDTWS(ByVal DTFo As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcMargin As Decimal, ByVal calcMarginYield As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal Desc As String, ByVal AccDate As Date, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double)
         <OperationContract()>
-        Sub UploadBoBndbyTranID(ByVal qBndTrnID As Date, ByVal TradeBlockBOUpload As String)
+        Sub UploadBoBndbyTranID(ByVal qBndTrnID As String, ByVal TradeBlockBOUpload As String)
     End Interface
 
 End Namespace

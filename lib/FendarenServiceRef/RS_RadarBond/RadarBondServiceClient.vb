@@ -160,7 +160,7 @@ Namespace RS_RadarBond
             Channel.UpdateFoBndTrnbyDTWS(DTFo, BndStock, SettCurr, Frequency, DealDate, ValueDate, CounterParty, CalcBuyYield, CalcPrice, PriceMax, LCD, NCD, TranMethod, CalcMargin, calcMarginYield, CrossTrade, MmEditRemark, DealerName, Desc, AccDate, GlobalFundCode, Totalface, TotalNetProceed, AccInt, BrokerComAmt, SettValue, Cost, OtherFees)
         End Sub
 
-        Public Sub UploadBoBndbyTranID(ByVal qBndTrnID As Date, ByVal TradeBlockBOUpload As String) Implements IRadarBondService.UploadBoBndbyTranID
+        Public Sub UploadBoBndbyTranID(ByVal qBndTrnID As String, ByVal TradeBlockBOUpload As String) Implements IRadarBondService.UploadBoBndbyTranID
             Channel.UploadBoBndbyTranID(qBndTrnID, TradeBlockBOUpload)
         End Sub
 

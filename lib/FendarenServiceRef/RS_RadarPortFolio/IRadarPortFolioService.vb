@@ -228,7 +228,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Sub UpdateMstWithPSECL(ByVal DtBizDate As Date, ByRef risMsg As String)
         <OperationContract()>
-        Sub UpdateMstWithSPPI(ByVal DtBizDate As Date, ByVal str As String)
+        Sub UpdateMstWithSPPI(ByVal DtBizDate As Date, ByRef str As String)
         <OperationContract()>
         Sub UpdateSettlementTrnBySettleIDForCshMaturity(ByVal SettleID As String, ByVal AdjNewProcess As Double)
         <OperationContract()>

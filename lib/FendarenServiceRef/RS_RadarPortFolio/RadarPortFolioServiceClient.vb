@@ -456,7 +456,7 @@ Namespace RS_RadarPortFolio
             Channel.UpdateMstWithPSECL(DtBizDate, risMsg)
         End Sub
 
-        Public Sub UpdateMstWithSPPI(ByVal DtBizDate As Date, ByVal str As String) Implements IRadarPortFolioService.UpdateMstWithSPPI
+        Public Sub UpdateMstWithSPPI(ByVal DtBizDate As Date, ByRef str As String) Implements IRadarPortFolioService.UpdateMstWithSPPI
             Channel.UpdateMstWithSPPI(DtBizDate, str)
         End Sub
 

@@ -16,7 +16,7 @@ Namespace RS_RadarReport
         <OperationContract()>
         Function GetCollateParamSettingbyTaskID(ByVal v_iTaskID As Integer) As dsSDFGeneral._CollateParamSettingDataTable
         <OperationContract()>
-        Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As DataTable
+        Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As dsSDFGeneral._CollateParamDataTable
         <OperationContract()>
         Sub CollateParamUpdateInsert(ByVal iTaskID As Integer, ByVal txtTaskName As String, ByVal sStandardParam As String, ByVal sType As String, ByVal sSubSearch As String, ByVal sDefValue As String, ByVal sCaption As String, ByVal cmbMailGroup As String, ByVal u_id As String, ByVal TabPage As String, ByVal sParam As String, ByVal i As Integer, ByVal Add As String, ByVal j As Integer, ByVal sOriTaskName As String)
         <OperationContract()>

@@ -32,7 +32,7 @@ Namespace RS_RadarReport
             Return Channel.GetCollateParamSettingbyTaskID(v_iTaskID)
         End Function
 
-        Public Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As DataTable Implements IRadarReportService.GetCollateParambyTaskID
+        Public Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As dsSDFGeneral._CollateParamDataTable Implements IRadarReportService.GetCollateParambyTaskID
             Return Channel.GetCollateParambyTaskID(v_iTaskID)
         End Function
 

@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of _CollateParamSettingRow)
 
             Public Sub New()
-                MyBase.New("_CollateParamSetting", "ArrCaption", GetType(String), "DefValue", GetType(Decimal), "MailGroup", GetType(String), "Parameter", GetType(String), "SubSearchInfo", GetType(String), "TaskName", GetType(String), "Type", GetType(String))
+                MyBase.New("_CollateParamSetting", "ArrCaption", GetType(String), "DefValue", GetType(String), "MailGroup", GetType(String), "Parameter", GetType(String), "SubSearchInfo", GetType(String), "TaskName", GetType(String), "Type", GetType(String))
             End Sub
 
             Public Function New_CollateParamSettingRow() As _CollateParamSettingRow
@@ -30,11 +30,11 @@ Namespace RS_RadarReport
                 End Set
             End Property
 
-            Public Property DefValue As Decimal
+            Public Property DefValue As String
                 Get
-                    Return GetValue(Of Decimal)("DefValue")
+                    Return GetValue(Of String)("DefValue")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("DefValue") = value
                 End Set
             End Property

@@ -65,6 +65,13 @@ Namespace Services
         End Sub
 
         Public Sub BondEVT(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal ImpairDate As Date, ByVal arg5 As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal arg10 As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal arg19 As Integer, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal arg25 As String, ByVal Comment As String, ByVal arg27 As String, ByVal arg28 As String, ByVal arg29 As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal arg35 As String) Implements IRadarBondService.BondEVT
+            ' The bond event (the impairment, BX) is booked on the holding (arg0) as entered: the units and
+            ' price, the proceeds and the gain realised, on the event's dates, with its parcel (arg18),
+            ' coupon dates (arg27, arg28), exchange rate (arg29) and investment type (arg35).
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo(arg5), "MasterBuyID", arg0, "qMasterID", arg0, "qFundCode", arg2, "qStockCode", arg3, "qProductType", "BND", "qTrnCode", arg5,
+                   "TradeDate", ImpairDate, "AccDate", ImpairDate2, "ValueDate", ImpairDate3, "PayDate", ImpairDate4, "UnitFaceValue", v_dblNewUnit, "TranPrice", v_dblNewPrice, "TranYTM", arg10,
+                   "SCNetProceed", v_dblNewProceed, "TranProceed", v_dblNewProceed2, "TranGains", v_dblNewRealisedGain, "ParcelID", arg18, "LCD", arg27, "NCD", arg28, "ExchgRateSF", arg29,
+                   "qInvType", arg35, "Remarks", Comment, "KeyInBy", U_ID, "KeyInDate", GetBoBizDate)
         End Sub
 
         Public Sub BondFoAAATranUpadate(ByVal dt As DataTable, ByVal i As Integer) Implements IRadarBondService.BondFoAAATranUpadate
@@ -72,6 +79,9 @@ Namespace Services
         End Sub
 
         Public Sub DeleteAllFoBndPositionTrn() Implements IRadarBondService.DeleteAllFoBndPositionTrn
+            ' A plain stand-in: before the outside Bloomberg trade feed is imported again, the server
+            ' deletes the bond trades that feed brought in. The feed's import (CommonService.ImportTranXML)
+            ' is outside and brings none here, and the stored bond orders are the dealers' own.
         End Sub
 
         Public Function GetBndAccrInterest(ByVal ValueDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal Coupon As Decimal, ByVal Frequency As Integer, ByVal ExcelBasis As Integer, ByVal omitted As Integer, ByVal omitted2 As Integer, ByVal MaturityDate As Date, ByVal Jan As Date, ByVal IssueDate As Date) As Double Implements IRadarBondService.GetBndAccrInterest
@@ -186,7 +196,9 @@ Namespace Services
             Return Filtered(Table("BoAAAPositionMstHst").Clone())
         End Function
 
+        ''' <summary>Sets the trade's trade matching (Omgeo) flag.</summary>
         Public Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal arg1 As String) Implements IRadarBondService.UpdateBondTranOmgeoFlag
+            If Table("FoBndPositionTrn").Select().Any(Function(r) Same(r("qBndTrnID"), V_TrnID)) Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", V_TrnID, "OmgeoFlag", arg1)
         End Sub
 
         ''' <summary>Sets the Uploaded flag of the stored orders the criteria selects ("qBndTrnID in ('A','B')").</summary>
@@ -209,8 +221,11 @@ Namespace Services
             Save(DTFo)
         End Sub
 
-        Public Sub UploadBoBndbyTranID(ByVal qBndTrnID As Date, ByVal TradeBlockBOUpload As String) Implements IRadarBondService.UploadBoBndbyTranID
+        ''' <summary>The breach decision on the bond trade: its Uploaded code becomes the one given (AA, AC, BF, BC, OA, OC).</summary>
+        Public Sub UploadBoBndbyTranID(ByVal qBndTrnID As String, ByVal TradeBlockBOUpload As String) Implements IRadarBondService.UploadBoBndbyTranID
+            If Table("FoBndPositionTrn").Select().Any(Function(r) Same(r("qBndTrnID"), qBndTrnID)) Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", qBndTrnID, "Uploaded", TradeBlockBOUpload)
         End Sub
+
 
         ''' <summary>
         ''' The fund's repo deals of the transaction code (as ProcessingService.ReverseRepoToCshEvent books them) running on

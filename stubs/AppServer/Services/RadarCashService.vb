@@ -12,9 +12,17 @@ Namespace Services
         End Function
 
         Public Sub ClearPlacements(ByVal arg0 As Integer) Implements IRadarCashService.ClearPlacements
+            ' A plain stand-in: before the group exception sheet's placements are uploaded, the server
+            ' clears the placements of the earlier upload of that kind (2). Nothing the upload stores
+            ' tells its placements from those other screens key in the same way (pending "F", no
+            ' breach "N/A"), so none is cleared here; the upload itself is stored (UploadCashPlacement).
         End Sub
 
         Public Sub DeleteAllFoCshPositionTrn() Implements IRadarCashService.DeleteAllFoCshPositionTrn
+            ' A plain stand-in: before the outside Bloomberg money market feed is imported again, the
+            ' server deletes the placements that feed brought in. The feed's import
+            ' (CommonService.ImportTranXML) is outside and brings none here, and the stored placements
+            ' are the dealers' own.
         End Sub
 
         Public Sub DeleteBufferSetting(ByVal FundCode As String) Implements IRadarCashService.DeleteBufferSetting
@@ -108,6 +116,9 @@ Namespace Services
         End Function
 
         Public Sub FENNODEXCashFlowInsertDeleteCCCBRPFP(ByVal ceTodayPlacement As Boolean, ByVal ceCBCC As Boolean, ByVal ceExcludeUnsettle As Boolean) Implements IRadarCashService.FENNODEXCashFlowInsertDeleteCCCBRPFP
+            ' A plain stand-in: for the one company (KB) that has it, the server rebuilds the cash flows
+            ' of its outside FENNODEX link (CC, CB, RP and FP flows) by rules only the real server holds;
+            ' the bank details then read the stored flows as they are.
         End Sub
 
         Public Function Get_FoCshBankDetailByFund_Currency(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements IRadarCashService.Get_FoCshBankDetailByFund_Currency
@@ -302,7 +313,10 @@ Namespace Services
         End Sub
 
         Public Sub UpdatePostionTrnCashRollOverFlagByEventID(ByVal qEventTrxID As String, ByVal CshRollOverFlag As String, ByVal U_ID As String) Implements IRadarCashService.UpdatePostionTrnCashRollOverFlagByEventID
+            ' The placement maturing is marked rolled over (its roll-over flag) by the user.
+            If Table("BoAAAPositionTrn").Select().Any(Function(r) Same(r("qEventTrxID"), qEventTrxID)) Then Upsert("BoAAAPositionTrn", 1, "qEventTrxID", qEventTrxID, "CshRollOverFlag", CshRollOverFlag, "KeyInBy", U_ID)
         End Sub
+
 
         Public Function UpdatePostionTrnTranIncomeByEventID(ByVal qEventTrxID As String, ByVal Adjustment As Decimal, ByVal Adjustment2 As Decimal, ByVal U_ID As String) As Boolean Implements IRadarCashService.UpdatePostionTrnTranIncomeByEventID
             ' The maturity's income becomes the adjustment and its net proceeds the adjusted settle amount.

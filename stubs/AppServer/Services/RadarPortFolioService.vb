@@ -70,6 +70,8 @@ Namespace Services
         End Sub
 
         Public Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal arg1 As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String) Implements IRadarPortFolioService.EInvoiceTmpInsert
+            ' A plain stand-in: the server writes the invoices or credit notes chosen into the file of the
+            ' e-invoice system (the EInvFilePath setting), an outside system that is not here.
         End Sub
 
         Public Function FENNODEX_AIMS_GenerateCAVC_Inc(ByVal DtBizDate As Date, ByVal CAVCDateFrom As String, ByVal CAVCDateTo As String, ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_AIMS_GenerateCAVC_Inc
@@ -115,6 +117,8 @@ Namespace Services
         End Function
 
         Public Sub GenCSVRamEcl(ByVal DtBizDate As Date) Implements IRadarPortFolioService.GenCSVRamEcl
+            ' A plain stand-in: the server writes the CSV template for the outside rating agency's (RAM)
+            ' ECL system, which is not here.
         End Sub
 
         Public Function GenerateECLDiminutionReport(ByVal DtRptDate As Date) As DsProBndBo.ECLDiminutionReportDataTable Implements IRadarPortFolioService.GenerateECLDiminutionReport
@@ -134,6 +138,8 @@ Namespace Services
         End Function
 
         Public Sub GetActiveRSPRecord() Implements IRadarPortFolioService.GetActiveRSPRecord
+            ' A plain stand-in: the server fetches the active regular savings plans from the outside
+            ' investor platform, which is not here.
         End Sub
 
         Public Function GetBoaaaPositionMstHstByMasterFlagMasterID(ByVal FUND As Integer, ByVal qStockCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetBoaaaPositionMstHstByMasterFlagMasterID
@@ -250,6 +256,8 @@ Namespace Services
         End Function
 
         Public Sub GetFPXEMandateRecord() Implements IRadarPortFolioService.GetFPXEMandateRecord
+            ' A plain stand-in: the server fetches the e-mandates from the outside FPX payment network,
+            ' which is not here.
         End Sub
 
         Public Function GetFundExpenses4TranApproval(ByVal DtBizDate As Date, ByVal GetBoBizDate As Date, ByVal BaseCurrencyCountryCode As String, ByVal Site As String) As DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable Implements IRadarPortFolioService.GetFundExpenses4TranApproval
@@ -329,6 +337,8 @@ Namespace Services
         End Function
 
         Public Sub GetPaymentGatewayRecord() Implements IRadarPortFolioService.GetPaymentGatewayRecord
+            ' A plain stand-in: the server fetches the payments from the outside payment gateway, which
+            ' is not here.
         End Sub
 
         Public Function GetPriceChangeLimitByCorpEvtType(ByVal value As String) As DsProGenBo.pGetLimitPercentageDataTable Implements IRadarPortFolioService.GetPriceChangeLimitByCorpEvtType
@@ -340,11 +350,23 @@ Namespace Services
         End Function
 
         Public Function GetSettlementView(ByVal ProductType As String, ByVal SettleDate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementView
-            Return ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            ' The settlements not reversed.
+            Dim result As DsProGenBo.v_BoAAASettlementTrnReversalDataTable = ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(AddressOf Reversed).ToArray()
+                row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementViewbyTrnCode
-            Return ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qStockCode", KeyOrAll(StockCode))
+            ' The settlements not reversed.
+            Dim result As DsProGenBo.v_BoAAASettlementTrnReversalDataTable = ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qStockCode", KeyOrAll(StockCode))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(AddressOf Reversed).ToArray()
+                row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetsettleTrnByAccDate(ByVal ToShortDateString As Date) As DsProGenBo.BoAAASettlementTrnDataTable Implements IRadarPortFolioService.GetsettleTrnByAccDate
@@ -356,7 +378,8 @@ Namespace Services
             Dim result As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable = ListRows(New dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable, "qFundCode", KeyOrAll(arg1))
             Dim settleIDs As List(Of String) = GetTranSettMasterDetails(arg0, arg1, arg2, arg3).Rows.Cast(Of DataRow).Select(Function(r) Text(r("SettleID"))).ToList()
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
-                If Not settleIDs.Contains(Text(row("qSettleID"))) Then row.Delete()
+                If Not settleIDs.Contains(Text(row("qSettleID"))) OrElse Reversed(row) Then row.Delete()
+
             Next
             result.AcceptChanges()
             Return result
@@ -454,6 +477,13 @@ Namespace Services
         End Sub
 
         Public Sub IRSFixing(ByVal DtOri As DataTable, ByVal FixDate As Date, ByVal AutoSettle As Boolean, ByVal IntInAdv As Boolean) Implements IRadarPortFolioService.IRSFixing
+            ' Each holding fixed moves on to its next period: the coupon date fixed (NCD) becomes its last
+            ' (LCD), the next one (NNCD) its coming one, at the float rate fixed (ValueYTM). The interest
+            ' postings of the fixing follow rules only the real server holds and are not booked here.
+            For Each fixedRow As DataRow In DtOri.Rows
+                If fixedRow.RowState = DataRowState.Deleted Then Continue For
+                SetOn({"pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"}, "qMasterID", Text(fixedRow("qMasterID")), "LCD", fixedRow("NCD"), "NCD", fixedRow("NNCD"), "ValueYTM", fixedRow("ValueYTM"))
+            Next
         End Sub
 
         Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Integer, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Integer) As Double Implements IRadarPortFolioService.IRSInterest
@@ -539,21 +569,74 @@ Namespace Services
         End Function
 
         Public Sub SELDALIX_LoadCSV_AgentMiscCommTran() Implements IRadarPortFolioService.SELDALIX_LoadCSV_AgentMiscCommTran
+            ' A plain stand-in: the server loads the agents' commission CSV of the outside distribution
+            ' system, which is not here.
         End Sub
 
         Public Sub SELDALIX_MstClient_UpdateSI(ByVal FundCode As String) Implements IRadarPortFolioService.SELDALIX_MstClient_UpdateSI
+            ' A plain stand-in: the server updates the fund's client record (its standing instruction) in
+            ' the outside distribution system, which is not here.
         End Sub
 
         Public Sub SELDALIX_ProcessFundPrice(ByVal qStockCode As String, ByVal Price As Decimal, ByVal PriceDate As Date) Implements IRadarPortFolioService.SELDALIX_ProcessFundPrice
+            ' A plain stand-in: the server sends the fund's price to the outside distribution system,
+            ' which is not here (the price itself is saved by the screen's own call).
         End Sub
 
         Public Sub SELDALIX_RejectRSPOrder(ByVal arg0 As String) Implements IRadarPortFolioService.SELDALIX_RejectRSPOrder
+            ' A plain stand-in: the server rejects the savings plan order in the outside distribution
+            ' system, which is not here.
         End Sub
 
         Public Sub SettReverse(ByVal qSettleID As String, ByVal ReversalDate As Date, ByVal RevDate As Date, ByVal qTrnCode As String) Implements IRadarPortFolioService.SettReverse
+            ' The settlement is marked reversed on the reversal date given (the accounting date when the
+            ' caller gives none), and the transactions it settled are unsettled again.
+            Dim dtReversal As Date = If(ReversalDate > Date.MinValue, ReversalDate, RevDate)
+            SetOn(SettlementTables, "qSettleID", qSettleID, "ReversalFlag", 1, "RevDate", dtReversal)
+            SetOn({"pBoAAAPositionTranSettMasterDetailSelect"}, "SettleID", qSettleID, "SettleID", "")
+            SetOn({"BoAAAPositionTrn"}, "qSettleID", qSettleID, "qSettleID", "", "SettFlag", "0")
         End Sub
 
+        ''' <summary>The store's tables holding settlements (by qSettleID) that the settlement listings read.</summary>
+        Private Shared ReadOnly SettlementTables As String() = {"BoAAASettlementTrn", "pBoAAASettTran", "v_BoAAASettlementTrnReversal", "pBoAAAPositionSettMasterDetailSelect"}
+
+        ''' <summary>The store's tables holding transactions (by qEventTrxID) that the transaction listings read.</summary>
+        Private Shared ReadOnly TransactionTables As String() = {"BoAAAPositionTrn", "v_BoAAAPositionTrn", "pBoAAAPositionTranSettMasterDetailSelect", "pv_BoAAAPositionTrnSelectUnSettleTrn"}
+
+        ''' <summary>
+        ''' Sets the (column, value) pairs on the stored rows whose key column holds the key, in each of
+        ''' the tables named that has the key column (a column a table lacks is added); the rows changed.
+        ''' </summary>
+        Private Function SetOn(ByVal tableNames As String(), ByVal keyColumn As String, ByVal key As String, ByVal ParamArray columnValues() As Object) As Integer
+            Dim changed As Integer = 0
+            If String.IsNullOrEmpty(key) Then Return 0
+            For Each tableName As String In tableNames
+                Dim store As DataTable = Table(tableName)
+                If Not store.Columns.Contains(keyColumn) Then Continue For
+                SyncLock store
+                    For i As Integer = 0 To columnValues.Length - 2 Step 2
+                        If Not store.Columns.Contains(CStr(columnValues(i))) Then store.Columns.Add(CStr(columnValues(i)), GetType(String))
+                    Next
+                    For Each row As DataRow In store.Select().Where(Function(r) Same(r(keyColumn), key))
+                        For i As Integer = 0 To columnValues.Length - 2 Step 2
+                            row(CStr(columnValues(i))) = ToType(columnValues(i + 1), store.Columns(CStr(columnValues(i))).DataType)
+                        Next
+                        changed += 1
+                    Next
+                    store.AcceptChanges()
+                End SyncLock
+            Next
+            Return changed
+        End Function
+
+        ''' <summary>True when the stored row is marked reversed (ReversalFlag 1).</summary>
+        Private Shared Function Reversed(ByVal row As DataRow) As Boolean
+            Return row.Table.Columns.Contains("ReversalFlag") AndAlso Text(row("ReversalFlag")) = "1"
+        End Function
+
         Public Sub TemporaryqAgentCodeImport() Implements IRadarPortFolioService.TemporaryqAgentCodeImport
+            ' A plain stand-in: the server imports the agent codes from the outside distribution system,
+            ' which is not here.
         End Sub
 
         Public Sub TranReverse(ByVal qEventTrxID As String, ByVal RevDate As Date, ByVal TradeDate As Date) Implements IRadarPortFolioService.TranReverse
@@ -573,6 +656,8 @@ Namespace Services
         End Sub
 
         Public Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal arg2 As String, ByVal GetIPAddress As String) Implements IRadarPortFolioService.Update_Workflow_API
+            ' A plain stand-in: the server queues the order's workflow step for the API of the outside
+            ' investor platform, which is not here.
         End Sub
 
         Public Sub UpdateaaAAASqlEnqSdf(ByVal DTTemplate As dsSDFGeneral.aaAAASqlEnqSdfDataTable) Implements IRadarPortFolioService.UpdateaaAAASqlEnqSdf
@@ -630,6 +715,19 @@ Namespace Services
         End Function
 
         Public Sub UpdateMstFromSPPIHst(ByVal DtDate As Date) Implements IRadarPortFolioService.UpdateMstFromSPPIHst
+            ' The SPPI results kept for the date (a result kept with no date counts for any date) go onto
+            ' the holdings of their stocks and into that date's pass/fail report.
+            For Each result As DataRow In Table("BoAAASPPIHst").Select().Where(Function(r) Not r.Table.Columns.Contains("HistoryDate") OrElse IsDBNull(r("HistoryDate")) OrElse InRange(r, "HistoryDate", DtDate, DtDate)).ToArray()
+                Dim sStock As String = If(result.Table.Columns.Contains("qStockCode"), Text(result("qStockCode")), Nothing)
+                If String.IsNullOrEmpty(sStock) Then Continue For
+                SetOn({"BoAAAPositionMstHst"}, "qStockCode", sStock, "SPPITestResult", result("SPPITestResult"))
+                Dim report As DataTable = Table("SPPIPassFailReport")
+                If Not report.Columns.Contains("TestResult") Then Continue For
+                For Each reported As DataRow In report.Select().Where(Function(r) Same(r("qStockCode"), sStock) AndAlso InRange(r, "HistoryDate", DtDate, DtDate))
+                    reported("TestResult") = ToType(result("SPPITestResult"), report.Columns("TestResult").DataType)
+                Next
+                report.AcceptChanges()
+            Next
         End Sub
 
         Public Sub UpdateMstHst_UnderlyingUpload(ByVal DateValue As Date, ByVal arg1 As Integer, ByVal DTResult As DataTable) Implements IRadarPortFolioService.UpdateMstHst_UnderlyingUpload
@@ -640,10 +738,15 @@ Namespace Services
             risMsg = ""
         End Sub
 
-        Public Sub UpdateMstWithSPPI(ByVal DtBizDate As Date, ByVal str As String) Implements IRadarPortFolioService.UpdateMstWithSPPI
+        Public Sub UpdateMstWithSPPI(ByVal DtBizDate As Date, ByRef str As String) Implements IRadarPortFolioService.UpdateMstWithSPPI
+            ' A plain stand-in: the SPPI assessment of the holdings follows credit risk rules that only the
+            ' real server holds; the message answered names the date asked and says it did not run here.
+            str = "SPPI assessment for " & DtBizDate.ToString("dd-MMM-yyyy") & " is not run by this server stand-in."
         End Sub
 
         Public Sub UpdateSettlementTrnBySettleIDForCshMaturity(ByVal SettleID As String, ByVal AdjNewProcess As Double) Implements IRadarPortFolioService.UpdateSettlementTrnBySettleIDForCshMaturity
+            ' The maturity's settlement takes the adjusted amount.
+            SetOn(SettlementTables, "qSettleID", SettleID, "SettleAmt", AdjNewProcess)
         End Sub
 
         Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
@@ -674,6 +777,8 @@ Namespace Services
         End Function
 
         Public Sub UpdateSettReverse(ByVal qSettleID As String, ByVal ReversalDate As Date) Implements IRadarPortFolioService.UpdateSettReverse
+            ' The settlement's reversal date becomes the one given.
+            SetOn(SettlementTables, "qSettleID", qSettleID, "RevDate", ReversalDate)
         End Sub
 
         Public Function UpdateStockCode(ByVal OriginalStockCode As String, ByVal NewStockCode As String, ByVal UpdateBy As String, ByVal StockName As String, ByVal Description As String) As Integer Implements IRadarPortFolioService.UpdateStockCode
@@ -709,10 +814,15 @@ Namespace Services
         End Sub
 
         Public Sub UpdateTranPayDate(ByVal qEventTrxID As String, ByVal editvalue As Date) Implements IRadarPortFolioService.UpdateTranPayDate
+            ' The transaction's payment (settlement) date becomes the one given.
+            SetOn(TransactionTables, "qEventTrxID", qEventTrxID, "PayDate", editvalue)
         End Sub
 
         Public Sub UpdateTranReverse(ByVal qEventTrxID As String, ByVal ReversalDate As Date) Implements IRadarPortFolioService.UpdateTranReverse
+            ' The transaction's reversal date becomes the one given.
+            SetOn(TransactionTables, "qEventTrxID", qEventTrxID, "RevDate", ReversalDate)
         End Sub
+
 
         Public Function GetEInvoiceCP() As DsProGenGST.aaAAAEInvoiceCounterPartySdfDataTable Implements IRadarPortFolioService.GetEInvoiceCP
             Return ListRows(New DsProGenGST.aaAAAEInvoiceCounterPartySdfDataTable)

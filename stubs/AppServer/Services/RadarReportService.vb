@@ -55,14 +55,32 @@ Namespace Services
         End Function
 
         Public Function GetCollateParamSettingbyTaskID(ByVal v_iTaskID As Integer) As dsSDFGeneral._CollateParamSettingDataTable Implements IRadarReportService.GetCollateParamSettingbyTaskID
-            Return Rows(New dsSDFGeneral._CollateParamSettingDataTable)
+            Return Rows(New dsSDFGeneral._CollateParamSettingDataTable, "Task_ID", v_iTaskID)
         End Function
 
-        Public Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As DataTable Implements IRadarReportService.GetCollateParambyTaskID
-            Return New DataTable("GetCollateParambyTaskID")
+        ''' <summary>The reports of the collate task (Report_ID and the parameter mapping of each), in their order.</summary>
+        Public Function GetCollateParambyTaskID(ByVal v_iTaskID As Integer) As dsSDFGeneral._CollateParamDataTable Implements IRadarReportService.GetCollateParambyTaskID
+            Return RowsWhere(New dsSDFGeneral._CollateParamDataTable, Function(r) Matches(r, {"Task_ID", v_iTaskID}), "Sequence")
         End Function
 
+        ''' <summary>
+        ''' Saves one report of a collate task, as the collate screen sends each report tab: the task's
+        ''' standard parameters, mail group and owner, and the report with its parameter mapping in the
+        ''' tab's place (i). A new task ("New": task 0) is numbered next, unless the user saved one of
+        ''' that name already in this save; a task edited ("Add") has its reports replaced from the first
+        ''' tab on (j 0).
+        ''' </summary>
         Public Sub CollateParamUpdateInsert(ByVal iTaskID As Integer, ByVal txtTaskName As String, ByVal sStandardParam As String, ByVal sType As String, ByVal sSubSearch As String, ByVal sDefValue As String, ByVal sCaption As String, ByVal cmbMailGroup As String, ByVal u_id As String, ByVal TabPage As String, ByVal sParam As String, ByVal i As Integer, ByVal Add As String, ByVal j As Integer, ByVal sOriTaskName As String) Implements IRadarReportService.CollateParamUpdateInsert
+            Dim tasks As DataTable = Table("_CollateParamSetting")
+            If Add <> "Add" Then
+                Dim named As DataRow = tasks.Select().FirstOrDefault(Function(r) Same(r("TaskName"), txtTaskName) AndAlso Same(r("User_ID"), u_id))
+                iTaskID = If(named IsNot Nothing, CInt(Val(Text(named("Task_ID")))), 1 + CInt(tasks.Select().Select(Function(r) Val(Text(r("Task_ID")))).DefaultIfEmpty(0).Max()))
+            ElseIf j = 0 Then
+                Delete("_CollateParam", "Task_ID", iTaskID)
+            End If
+            Upsert("_CollateParamSetting", 1, "Task_ID", iTaskID, "TaskName", txtTaskName, "Parameter", sStandardParam, "Type", sType, "SubSearchInfo", sSubSearch, "DefValue", sDefValue, "ArrCaption", sCaption, "MailGroup", cmbMailGroup, "User_ID", u_id)
+            Delete("_CollateParam", "Task_ID", iTaskID, "Report_ID", TabPage)
+            Insert("_CollateParam", "Task_ID", iTaskID, "Report_ID", TabPage, "Parameter", sParam, "Sequence", i)
         End Sub
 
         Public Function GetReportTemplateByName(ByVal v_sRptName As String) As dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable Implements IRadarReportService.GetReportTemplateByName
@@ -148,7 +166,9 @@ Namespace Services
             Return result
         End Function
 
+        ''' <summary>The layout the report designer saved is kept as the user report's file (read back by its name).</summary>
         Public Sub SaveUserDefinedRptFile(ByVal Name As String, ByVal sSQL As String) Implements IRadarReportService.SaveUserDefinedRptFile
+            Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", Name, "File", sSQL)
         End Sub
 
         Public Function GetReportWizardTreeWithPermission(ByVal u_id As String) As dsClReportWizard._ReportWizardTreeDataTable Implements IRadarReportService.GetReportWizardTreeWithPermission
@@ -351,11 +371,18 @@ Namespace Services
             Upsert("aaAAARepWizSdf", 1, "qRepID", sRptID, "RepDesc", sRptDescription, "ArrCaption", sCaption, "ArrCtlType", sCtlType, "ArrDefValue", sDefValue, "ArrParamName", sParamName, "RptPath", sRptPath, "SubSearchInfo", sSubSearch, "Visible", sParamVisible, "KeyInDate", p10, "KeyInBy", u_id)
         End Sub
 
+        ''' <summary>Keeps one table (query) of a layout report: its name, query text and type (D data, L look-up); saved again it is replaced.</summary>
         Public Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal p5 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportTableRecord
+            Upsert("aaAAARptQuerySdf", 2, "qRepID", sRptID, "TableName", sArrayParamName, "Query", sArrayCaption, "Type", sArraySubSearch, "KeyInDate", p5, "KeyInBy", u_id)
         End Sub
 
+        ''' <summary>The report's tables (queries): report ID, table name, query and type, in that order, as the wizard reads them.</summary>
         Public Function GetaaAAARptQuerySdfByRepID(ByVal dxDefault As String) As DataTable Implements IRadarReportService.GetaaAAARptQuerySdfByRepID
-            Return New DataTable("GetaaAAARptQuerySdfByRepID")
+            Dim result As New DataTable("aaAAARptQuerySdf")
+            For Each name As String In {"qRepID", "TableName", "Query", "Type"}
+                result.Columns.Add(name, GetType(String))
+            Next
+            Return RowsWhere(result, Function(r) Matches(r, {"qRepID", If(dxDefault, "")}))
         End Function
 
         Public Sub DeleteReportWizardRecord(ByVal CmbRptID As String) Implements IRadarReportService.DeleteReportWizardRecord
@@ -363,7 +390,9 @@ Namespace Services
         End Sub
 
         Public Sub DeleteReportTableRecord(ByVal CmbRptID As String) Implements IRadarReportService.DeleteReportTableRecord
+            Delete("aaAAARptQuerySdf", "qRepID", CmbRptID)
         End Sub
+
 
         Public Function GenerateDailySchedulerReport(ByVal cmbExportType As String, ByVal dtpStartdate As String, ByVal v_sErr As String) As Boolean Implements IRadarReportService.GenerateDailySchedulerReport
             Return False

@@ -27,11 +27,39 @@ Namespace DevExpress.XtraReports.UI
         Public Sub LoadLayout(stream As IO.Stream)
             If stream.CanSeek Then stream.Position = 0
             LayoutText = New IO.StreamReader(stream).ReadToEnd()
+            ReadDataSource()
         End Sub
 
         Public Sub LoadLayout(fileName As String)
             LayoutText = IO.File.ReadAllText(fileName)
+            ReadDataSource()
         End Sub
+
+        ''' <summary>
+        ''' A layout in XML form keeps its SQL data source among its stored components (ComponentStorage,
+        ''' the source's own XML in its Base64 attribute or inside it): that source, with its queries by
+        ''' name, becomes the report's DataSource. A layout of another form leaves DataSource as it is.
+        ''' </summary>
+        Private Sub ReadDataSource()
+            Dim layout As System.Xml.Linq.XDocument
+            Try
+                layout = System.Xml.Linq.XDocument.Parse(If(LayoutText, ""))
+            Catch ex As System.Xml.XmlException
+                Return
+            End Try
+            Dim stored = layout.Descendants("ComponentStorage").Elements().FirstOrDefault(Function(item) CStr(item.Attribute("ObjectType")) IsNot Nothing AndAlso CStr(item.Attribute("ObjectType")).StartsWith("DevExpress.DataAccess.Sql.SqlDataSource"))
+            If stored Is Nothing Then Return
+            Dim content As System.Xml.Linq.XElement = stored.Element("SqlDataSource")
+            If stored.Attribute("Base64") IsNot Nothing Then content = System.Xml.Linq.XElement.Parse(System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(CStr(stored.Attribute("Base64")))))
+            Dim source As New DevExpress.DataAccess.Sql.SqlDataSource With {.Name = CStr(stored.Attribute("Name"))}
+            If content IsNot Nothing Then
+                For Each query In content.Elements("Query")
+                    source.Queries.Add(New DevExpress.DataAccess.Sql.SqlQuery With {.Name = CStr(query.Attribute("Name"))})
+                Next
+            End If
+            DataSource = source
+        End Sub
+
 
         Public Sub SaveLayout(stream As IO.Stream)
             Dim w As New IO.StreamWriter(stream)
