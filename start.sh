@@ -8,8 +8,10 @@ mono stubs/AppServer/bin/Debug/net48/AppServer.exe "$PORT" &
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
 for i in $(seq 1 50); do (echo > /dev/tcp/127.0.0.1/$PORT) 2>/dev/null && break; sleep 0.2; done
+# The client runs in its own folder, where its report folder (Report/, the company setting CrystalReportPath) is.
+cd src/bin/Debug/net48
 if [ -n "${DISPLAY:-}" ]; then
-  mono src/bin/Debug/net48/ObreRo.exe
+  mono ObreRo.exe
 else
-  xvfb-run -a mono src/bin/Debug/net48/ObreRo.exe
+  xvfb-run -a mono ObreRo.exe
 fi

@@ -62,33 +62,35 @@ Public Class CashAndBondScreensTests
         IO.File.Delete(filled)
     End Sub
 
-    ' BOND / PRIVATE BANKING > Bond Confirmation Letter: with no layout file in the company's report
-    ' folder the screen says so and stays empty; with it there, the viewer shows the confirmation
-    ' letter for the company and the signed-in user.
+    ' BOND / PRIVATE BANKING > Bond Confirmation Letter: the viewer shows the confirmation letter of the
+    ' program's report folder for the company and the signed-in user; with the company's report folder
+    ' lacking the layout, the screen says so and stays empty.
     <Fact>
     Public Sub BondConfirmationLetterShowsTheLetterOnlyWhenItsLayoutIsThere()
         SignIn()
-        ' joined as the screen joins them, by plain concatenation
-        Dim layout As String = FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & "CrBndConfirmation.rpt"
-        If IO.File.Exists(layout) Then IO.File.Delete(layout)
-        Dim missing As New ObreRo.UCRBConfirmationLetter
-        Dim viewersWithout As Integer = -1
-        OpenTab(missing, "Bond Confirmation Letter", Sub() viewersWithout = AllControls(missing).Count(Function(c) c.Name = "CrystalReportViewer"))
-        Assert.Single(Messages)
-        Assert.Contains("does not exist", Messages(0))
-        Assert.EndsWith("CrBndConfirmation.rpt", Messages(0))
-        Assert.Equal(0, viewersWithout)
-
-        If IO.Path.GetDirectoryName(layout) <> "" Then IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(layout))
-        IO.File.WriteAllText(layout, "")
         Dim shown As New ObreRo.UCRBConfirmationLetter
-        Dim source As Object = Nothing
-        OpenTab(shown, "Bond Confirmation Letter", Sub() source = CType(AllControls(shown).First(Function(c) c.Name = "CrystalReportViewer"), Object).ReportSource)
-        IO.File.Delete(layout)
+        Dim source As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        OpenTab(shown, "Bond Confirmation Letter", Sub() source = CType(CType(AllControls(shown).First(Function(c) c.Name = "CrystalReportViewer"), Object).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument))
         Assert.Empty(Messages)
-        Assert.EndsWith("CrBndConfirmation", CStr(source.Name))
+        Assert.Equal("Report/CrBndConfirmation.rpt", source.FilePath)
         Assert.Equal(ObreRo.MdlGlobalVariable.g_CurrentCompanyID, CStr(source.ParameterFields.Item(0).CurrentValues.ToString()))
         Assert.Equal("admin", CStr(source.ParameterFields.Item(1).CurrentValues.ToString()))
+
+        ' another report folder, without the layout (the setting put back after)
+        Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'CrystalReportPath'")(0)
+        Dim folder As String = CStr(setting("S_Value"))
+        Dim missing As New ObreRo.UCRBConfirmationLetter
+        Dim viewersWithout As Integer = -1
+        setting("S_Value") = IO.Path.GetTempPath()
+        Try
+            OpenTab(missing, "Bond Confirmation Letter", Sub() viewersWithout = AllControls(missing).Count(Function(c) c.Name = "CrystalReportViewer"))
+        Finally
+            setting("S_Value") = folder
+        End Try
+        Assert.Single(Messages)
+        Assert.Contains("does not exist", Messages(0))
+        Assert.EndsWith(IO.Path.GetTempPath() & "CrBndConfirmation.rpt", Messages(0))
+        Assert.Equal(0, viewersWithout)
     End Sub
 
     ' PORTFOLIO > Cash Deal Entry: the screen opens clean; Save with the fields empty asks nothing and

@@ -25,14 +25,11 @@ Public Class EquityOrderScreensTests
 
     ' EQUITY > Print Confirmation (the local dialog, used when no web report viewer is set up):
     ' OK with no purchase/sale choice is refused; Foreign + Sales opens the foreign confirmation
-    ' report for the sales of the foreign business date; the local report's file is missing, so
-    ' the check refuses it with the path.
+    ' report for the sales of the foreign business date (its layout in the program's report folder);
+    ' a local report whose file is missing is refused by the check with the path.
     <Fact>
     Public Sub PrintConfirmationChoiceOpensTheForeignSalesReportAndAMissingReportIsRefused()
         SignIn()
-        IO.Directory.CreateDirectory("/tmp/ObreRoReports")
-        IO.File.WriteAllText("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Foreign.rpt", "")
-        IO.File.Delete("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Local.rpt")
         Dim frmRSPrintConfirmation As New ObreRo.FormRadarStockPrintConfirmation
         Dim refused As List(Of String) = Nothing, stayedOpen As Boolean = False
         OpenDialog(frmRSPrintConfirmation, Sub()
@@ -62,15 +59,21 @@ Public Class EquityOrderScreensTests
                                                           End Sub)
         Assert.Empty(Messages)
         Dim foreignDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(1, 0)
-        Assert.Equal("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Foreign.rpt", report.FilePath)
+        Assert.Equal("Report/crRSBrokerConfirmationAllTran_Foreign.rpt", report.FilePath)
         Assert.Equal(FendarenMultilingual.Class_EN_US.Str_EquitySalesListingon & foreignDate.ToString("d"), CStr(Parameter(report, 0)))
         Assert.Equal("SS", CStr(Parameter(report, 2)))
         Assert.Equal("admin", CStr(Parameter(report, 3)))
 
-        ' Local: its report file is not there.
+        ' Local, its record naming a file that is not there (put back after).
         Messages.Clear()
         ObreRo.UcRSPrintComfirmation.SetLocalForeign(0)
-        Assert.False(ObreRo.UcRSPrintComfirmation.CheckReportExist())
+        Dim localRecord As DataRow = AppServer.Store.Table("aaAAARepWizSdf").Select("qRepID = 'crRSBrokerConfirmationAllTran_Local'")(0)
+        localRecord("RptPath") = "Missing/crRSBrokerConfirmationAllTran_Local.rpt"
+        Try
+            Assert.False(ObreRo.UcRSPrintComfirmation.CheckReportExist())
+        Finally
+            localRecord("RptPath") = "crRSBrokerConfirmationAllTran_Local.rpt"
+        End Try
         Assert.Contains(Messages, Function(m) m.Contains("does not exist") AndAlso m.Contains("crRSBrokerConfirmationAllTran_Local.rpt"))
     End Sub
 
@@ -168,8 +171,6 @@ Public Class EquityOrderScreensTests
     <Fact>
     Public Sub EqtPrintConfirmationShowsTheLocalReportOfAllTransactions()
         SignIn()
-        IO.Directory.CreateDirectory("/tmp/ObreRoReports")
-        IO.File.WriteAllText("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Local.rpt", "")
         Dim uc As New ObreRo.UcRSPrintComfirmation
         ObreRo.UcRSPrintComfirmation.SetTrnCode("ALL")
         ObreRo.UcRSPrintComfirmation.SetLocalForeign(0)
@@ -179,7 +180,7 @@ Public Class EquityOrderScreensTests
                                                                  End Sub)
         Assert.Empty(Messages)
         Dim localDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
-        Assert.Equal("/tmp/ObreRoReports/crRSBrokerConfirmationAllTran_Local.rpt", report.FilePath)
+        Assert.Equal("Report/crRSBrokerConfirmationAllTran_Local.rpt", report.FilePath)
         Assert.Equal(FendarenMultilingual.Class_EN_US.Str_TransactionListingon & localDate.ToString("d"), CStr(Parameter(report, 0)))
         Assert.Equal("*", CStr(Parameter(report, 2)))
     End Sub

@@ -3,15 +3,6 @@
 ' the application server stand-in.
 Public Class ReportScreensTests
 
-    ''' <summary>The report file the wizard record names, as a blank placeholder in the report folder
-    ''' (the company setting CrystalReportPath, relative to the working folder).</summary>
-    Private Shared Sub PlaceReportFile(ByVal fileName As String)
-        ' joined as the preview joins them, by plain concatenation
-        Dim path As String = FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & fileName
-        If IO.Path.GetDirectoryName(path) <> "" Then IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
-        If Not IO.File.Exists(path) Then IO.File.WriteAllText(path, "")
-    End Sub
-
     ''' <summary>What the preview buttons' handlers do: the report id, then SetParameter (which shows the
     ''' parameter dialog), then the preview docked in a window of its own; the step fills the dialog.</summary>
     Private Shared Function RunPreview(ByVal rptId As String, ByVal fillParameters As Action(Of ObreRo.FormRRAutoParam), ByVal thenOnPreview As Action(Of ObreRo.UCRRReportPreview)) As ObreRo.UCRRReportPreview
@@ -40,14 +31,13 @@ Public Class ReportScreensTests
 
     ' EQUITY > Print All By Manager, SBL > SBL Transaction Listing and UNIT PRICING > U.P. Publish
     ' Detail: each button's report id finds its wizard record, whose parameters the dialog asks for;
-    ' the values entered go to the report shown.
+    ' the values entered go to the report shown, its layout the one in the program's report folder.
     <Theory>
     <InlineData("crRSBrokerConfirmationAllTran_ByManager", "@DateTo", "@ManagerCode", "MGR01")>
     <InlineData("CrBoAAAPositionTrn(SBL)", "@DateTo", "@FundCode", "FUND02")>
     <InlineData("crUPPublishPriceDetail", "@PriceDate", "@FundCode", "FUND01")>
     Public Sub PreviewButtonShowsItsReportWithTheParametersEntered(ByVal rptId As String, ByVal dateParam As String, ByVal textParam As String, ByVal textValue As String)
         SignIn()
-        PlaceReportFile(rptId & ".rpt")
         Dim dialogTitle As String = Nothing
         Dim shown As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         RunPreview(rptId, Sub(f)
@@ -58,7 +48,7 @@ Public Class ReportScreensTests
                           End Sub, Sub(uc) shown = ReportShown(uc))
         Assert.Empty(Messages)
         Assert.Equal(CStr(AppServer.Store.Table("aaAAARepWizSdf").Select("qRepID = '" & rptId & "'")(0)("RepDesc")), dialogTitle)
-        Assert.EndsWith(rptId & ".rpt", shown.FilePath)
+        Assert.Equal("Report/" & rptId & ".rpt", shown.FilePath)
         Assert.Equal(New Date(2026, 10, 30), CDate(CType(shown.ParameterFields(dateParam).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value))
         Assert.Equal(textValue, CStr(CType(shown.ParameterFields(textParam).CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value))
     End Sub
@@ -68,7 +58,6 @@ Public Class ReportScreensTests
     <Fact>
     Public Sub PreviewShowsNothingWhenTheParametersAreCancelledOrTheReportIsUnknown()
         SignIn()
-        PlaceReportFile("crUPPublishPriceDetail.rpt")
         Dim cancelled = RunPreview("crUPPublishPriceDetail", Sub(f) f.Close(), Nothing)
         Assert.Empty(Messages)
         Assert.Null(cancelled.Parent)
@@ -83,7 +72,6 @@ Public Class ReportScreensTests
     <Fact>
     Public Sub PreviewMailsTheReportAsPdfToTheRecipient()
         SignIn()
-        PlaceReportFile("crUPPublishPriceDetail.rpt")
         Dim outbox As String = Microsoft.Office.Interop.Outlook.MailItem.OutboxFolder
         Dim before As New HashSet(Of String)(If(IO.Directory.Exists(outbox), IO.Directory.GetFiles(outbox), {}))
         Dim subject As String = Nothing, refused As New List(Of String)

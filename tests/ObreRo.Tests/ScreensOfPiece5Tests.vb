@@ -193,45 +193,102 @@ Public Class ScreensOfPiece5Tests
         Return String.Join(",", nodes.Cast(Of TreeNode).Select(Function(n) n.Text & If(n.Nodes.Count > 0, "(" & Tree(n.Nodes) & ")", "")))
     End Function
 
+    ''' <summary>Double-clicks the node as the user would.</summary>
+    Private Shared Sub DoubleClickNode(ByVal tree As TreeView, ByVal node As TreeNode)
+        GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0)})
+    End Sub
+
     ' REPORT > Crystal Reports: the report tree the user may open is built from the report wizard tree,
-    ' roots (parent 0) with their reports under them, each report's tag its report id.
+    ' roots (parent 0) with their reports under them, each report's tag its report id. Fund Holding,
+    ' double-clicked, asks for its parameters and previews its layout (in the program's report folder)
+    ' with the values entered.
     <Fact>
-    Public Sub CrystalReportsShowsTheReportTree()
+    Public Sub CrystalReportsShowsTheReportTreeAndPreviewsFundHolding()
         SignIn()
         Dim UC As New UcRRMain
+        Dim dialogTitle As String = Nothing, shown As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         OpenTab(UC, "Crystal Report",
                 Sub()
                     Dim treeSdf As TreeView = Find(Of TreeView)(UC, "TreeSDF")
                     Assert.Equal("Daily Reports(Fund Holding),Monthly Reports(Cash Movement)", Tree(treeSdf.Nodes))
                     Assert.Equal(102, CInt(treeSdf.Nodes(1).Nodes(0).Tag))
+                    WhenShown(Of FormRRAutoParam)(Sub(f)
+                                                      dialogTitle = f.Text
+                                                      Find(Of DevExpress.XtraEditors.DateEdit)(f, "@AsAt").DateTime = New Date(2026, 10, 30)
+                                                      Find(Of DevExpress.XtraEditors.BaseEdit)(f, "@FundCode").EditValue = "FUND02"
+                                                      Press(f, "btnOK")
+                                                  End Sub)
+                    DoubleClickNode(treeSdf, treeSdf.Nodes(0).Nodes(0))
+                    Dim preview As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Visible AndAlso f.Controls.OfType(Of UCRRReportPreview)().Any())
+                    shown = CType(CType(AllControls(preview).First(Function(c) c.Name = "CRViewer"), Object).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                    preview.Close()
                 End Sub)
         Assert.Empty(Messages)
+        Assert.Equal("Fund Holding", dialogTitle)
+        Assert.Equal("Report/crFundHolding.rpt", shown.FilePath)
+        Assert.Equal(New Date(2026, 10, 30), CDate(CType(shown.ParameterFields("@AsAt").CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value))
+        Assert.Equal("FUND02", CStr(CType(shown.ParameterFields("@FundCode").CurrentValues(0), CrystalDecisions.Shared.ParameterDiscreteValue).Value))
     End Sub
 
     ' REPORT > Excel Report: the Excel report tree is built from the same tree, its roots those of parent -1.
+    ' Fund Valuation Sheet, double-clicked, copies its add-ins and template from the program's report
+    ' folder to the user's report folder and opens the workbook in Excel.
     <Fact>
-    Public Sub ExcelReportShowsTheExcelReportTree()
+    Public Sub ExcelReportShowsTheExcelReportTreeAndOpensFundValuationSheet()
         SignIn()
+        Dim shownBook As String = IO.Path.Combine(Microsoft.Office.Interop.Excel.Application.ShownFolder, "Fund Valuation Sheet.xlsx")
+        If IO.File.Exists(shownBook) Then IO.File.Delete(shownBook)
+        Dim logged As String = Nothing
         OpenTab(New UCRRExcelMain, "Excel Report",
                 Sub()
-                    Dim treeSdf As TreeView = Find(Of TreeView)(Application.OpenForms.OfType(Of FormRadarPortFolioMain)().Last(), "TreeSDF")
+                    Dim screen As Form = Application.OpenForms.OfType(Of FormRadarPortFolioMain)().Last()
+                    Dim treeSdf As TreeView = Find(Of TreeView)(screen, "TreeSDF")
                     Assert.Equal("Excel Daily(Fund Valuation Sheet)", Tree(treeSdf.Nodes))
                     Assert.Equal(201, CInt(treeSdf.Nodes(0).Nodes(0).Tag))
+                    DoubleClickNode(treeSdf, treeSdf.Nodes(0).Nodes(0))
+                    Application.DoEvents()
+                    Dim log As ListBox = Find(Of ListBox)(screen, "ListBoxActionLog")
+                    logged = CStr(log.Items(log.Items.Count - 1))
                 End Sub)
         Assert.Empty(Messages)
+        Dim localReports As String = ObreRo.MainMdl.getLocalReportDirectory()
+        Assert.Equal(IO.Path.Combine(localReports, "Fund Valuation Sheet.xlsx") & " file opened. ", logged)
+        Assert.True(IO.File.Exists((localReports & "/newFendaren.xla").Replace("\"c, "/"c)))
+        Using book As New ClosedXML.Excel.XLWorkbook(shownBook)
+            Assert.Equal({"Sheet1"}, book.Worksheets.Select(Function(w) w.Name).ToArray())
+        End Using
     End Sub
     ' REPORT > User Report: the user-defined reports are listed under their report type, each type once,
-    ' reports by name within it.
+    ' reports by name within it. Daily Cash Balance, double-clicked, asks for its fund and previews
+    ' the report (its data source's rows for that fund come from the SQL the server answers).
     <Fact>
-    Public Sub UserReportListsTheUserDefinedReportsByType()
+    Public Sub UserReportListsTheUserDefinedReportsByTypeAndPreviewsDailyCashBalance()
         SignIn()
+        Dim dialogTitle As String = Nothing, rows As List(Of String) = Nothing
         OpenTab(New UCRRUserReportViewer, "User Defined Report",
                 Sub()
                     Dim treeSdf As TreeView = Find(Of TreeView)(Application.OpenForms.OfType(Of FormRadarPortFolioMain)().Last(), "TreeSDF")
                     Assert.Equal("Cash Reports(Daily Cash Balance),Holding Reports(Holdings by Fund,Holdings by Sector)", Tree(treeSdf.Nodes))
                     Assert.Equal("UDR_HOLD_BYSECTOR", CStr(treeSdf.Nodes(1).Nodes(1).Tag))
+                    WhenShown(Of FormRRAutoParam)(Sub(f)
+                                                      dialogTitle = f.Text
+                                                      Press(f, "btnOK")
+                                                  End Sub)
+                    ' the preview is modal: read and closed once shown
+                    Dim watch As New Timer With {.Interval = 100}
+                    AddHandler watch.Tick, Sub()
+                                               Dim preview As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text = "Print Preview")
+                                               If preview Is Nothing Then Return
+                                               watch.Stop()
+                                               rows = AllControls(preview).OfType(Of DataGridView)().First().Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)))).ToList()
+                                               preview.Close()
+                                           End Sub
+                    watch.Start()
+                    DoubleClickNode(treeSdf, treeSdf.Nodes(0).Nodes(0))
                 End Sub)
         Assert.Empty(Messages)
+        Assert.Equal("Daily Cash Balance", dialogTitle)
+        Assert.Equal("UDR_CASH_DAILY", rows(0))
     End Sub
     ' COMPLIANCE > Breach Approval: Browse lists the breaches of the chosen product type on the chosen
     ' trade date; another product type or another date lists none of them.

@@ -374,8 +374,10 @@ Namespace Services
         End Function
 
         Public Function GetReportPathByRepID(ByVal crRSBrokerConfirmationAllTran As String) As String Implements IRadarReportService.GetReportPathByRepID
-            ' The report's file as the report wizard's record of that ID names it.
-            Return If(Find("RptPath", "aaAAARepWizSdf", "qRepID", crRSBrokerConfirmationAllTran), "")
+            ' The report's file as the report wizard's record of that ID names it, in the company's report
+            ' folder (the setting CrystalReportPath, joined as the client joins it).
+            Dim file As String = Find("RptPath", "aaAAARepWizSdf", "qRepID", crRSBrokerConfirmationAllTran)
+            Return If(file Is Nothing, "", Setting("CrystalReportPath") & file)
         End Function
 
     End Class
