@@ -27,9 +27,10 @@ Public Module Files
         Return New Byte() {}
     End Function
 
-    ''' <summary>The company's report folder, a path relative to the server's own folder.</summary>
+    ''' <summary>The company's report folder, a path relative to the server's own folder (the
+    ''' application's base folder: a test runner may run a shadow copy of the assembly).</summary>
     Private Function ReportFolder() As String
-        Return Path.Combine(Path.GetDirectoryName(GetType(Files).Assembly.Location), If(Store.Setting("CrystalReportPath"), "").Replace("\"c, Path.DirectorySeparatorChar))
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, If(Store.Setting("CrystalReportPath"), "").Replace("\"c, Path.DirectorySeparatorChar))
     End Function
 
     Public Sub Write(ByVal folder As String, ByVal fileName As String, ByVal data As Byte())

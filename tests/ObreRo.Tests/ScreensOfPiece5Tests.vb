@@ -193,11 +193,6 @@ Public Class ScreensOfPiece5Tests
         Return String.Join(",", nodes.Cast(Of TreeNode).Select(Function(n) n.Text & If(n.Nodes.Count > 0, "(" & Tree(n.Nodes) & ")", "")))
     End Function
 
-    ''' <summary>Double-clicks the node as the user would.</summary>
-    Private Shared Sub DoubleClickNode(ByVal tree As TreeView, ByVal node As TreeNode)
-        GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0)})
-    End Sub
-
     ' REPORT > Crystal Reports: the report tree the user may open is built from the report wizard tree,
     ' roots (parent 0) with their reports under them, each report's tag its report id. Fund Holding,
     ' double-clicked, asks for its parameters and previews its layout (in the program's report folder)
@@ -236,8 +231,6 @@ Public Class ScreensOfPiece5Tests
     <Fact>
     Public Sub ExcelReportShowsTheExcelReportTreeAndOpensFundValuationSheet()
         SignIn()
-        Dim shownBook As String = IO.Path.Combine(Microsoft.Office.Interop.Excel.Application.ShownFolder, "Fund Valuation Sheet.xlsx")
-        If IO.File.Exists(shownBook) Then IO.File.Delete(shownBook)
         Dim logged As String = Nothing
         OpenTab(New UCRRExcelMain, "Excel Report",
                 Sub()
@@ -254,9 +247,7 @@ Public Class ScreensOfPiece5Tests
         Dim localReports As String = ObreRo.MainMdl.getLocalReportDirectory()
         Assert.Equal(IO.Path.Combine(localReports, "Fund Valuation Sheet.xlsx") & " file opened. ", logged)
         Assert.True(IO.File.Exists((localReports & "/newFendaren.xla").Replace("\"c, "/"c)))
-        Using book As New ClosedXML.Excel.XLWorkbook(shownBook)
-            Assert.Equal({"Sheet1"}, book.Worksheets.Select(Function(w) w.Name).ToArray())
-        End Using
+        Assert.Equal(IO.File.ReadAllBytes("Report/Fund Valuation Sheet.xlsx"), IO.File.ReadAllBytes(IO.Path.Combine(localReports, "Fund Valuation Sheet.xlsx").Replace("\"c, "/"c)))
     End Sub
     ' REPORT > User Report: the user-defined reports are listed under their report type, each type once,
     ' reports by name within it. Daily Cash Balance, double-clicked, asks for its fund and previews

@@ -211,6 +211,11 @@ Public Module UiDriver
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rows, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Double-clicks the tree's node as the user would.</summary>
+    Public Sub DoubleClickNode(ByVal tree As TreeView, ByVal node As TreeNode)
+        GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0)})
+    End Sub
+
     ''' <summary>The values of that column in the rows the grid lists (deleted rows left out).</summary>
     Public Function ListedIn(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
