@@ -52,7 +52,7 @@ Public Class ServerOperationsBTests
 
     ' REPORT > Report Wizard, a layout report (.repx): the tables (queries) of the layout picked are listed
     ' with the query and type entered and saved; chosen again the report lists them; deleted, its tables go.
-    <Fact(Skip:="Hangs in the wizard's layout path under the stand-in; cause not found yet")>
+    <Fact>
     Public Sub ReportWizardKeepsTheTablesOfALayoutReportAndDeletesThemWithIt()
         SignIn()
         Dim rptId As String = "dxWiz" & Guid.NewGuid().ToString("N").Substring(0, 6)

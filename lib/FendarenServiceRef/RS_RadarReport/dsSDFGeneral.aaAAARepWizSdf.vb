@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of aaAAARepWizSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAARepWizSdf", "ArrCaption", GetType(String), "ArrCtlType", GetType(String), "ArrDefValue", GetType(String), "ArrParamName", GetType(String), "RepDesc", GetType(String), "RptPath", GetType(String), "SubSearchInfo", GetType(String), "Visible", GetType(String), "qRepID", GetType(String))
+                MyBase.New("aaAAARepWizSdf", "ArrCaption", GetType(String), "ArrCtlType", GetType(String), "ArrDefValue", GetType(String), "ArrParamName", GetType(String), "RepDesc", GetType(String), "RptPath", GetType(String), "SubSearchInfo", GetType(String), "Visible", GetType(String), "qRepID", GetType(String), "KeyInDate", GetType(Date), "KeyInBy", GetType(String))
             End Sub
 
             Public Function NewaaAAARepWizSdfRow() As aaAAARepWizSdfRow
