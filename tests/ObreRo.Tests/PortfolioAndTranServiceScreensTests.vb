@@ -195,7 +195,7 @@ Public Class PortfolioAndTranServiceScreensTests
     Public Sub SettlementLegOfACustodianIsSavedAndListedAgain()
         SignIn()
         Dim UC As New ObreRo.UcRPPortHoldingMatch
-        Dim first As DataTable = Nothing, again As DataTable = Nothing
+        Dim first As DataTable = Nothing, again As DataTable = Nothing, brokers As DataTable = Nothing
         Dim blockedMessages As Integer = -1
         OpenTab(UC, "Portfolio Holding Match",
                 Sub()
@@ -213,7 +213,11 @@ Public Class PortfolioAndTranServiceScreensTests
                             again = CType(Find(Of GridControl)(f, "GridSettLeg").DataSource, DataTable)
                         End Sub)
                     Press(UC, "BtnSettLeq")
+                    ' Refresh lists the custodians matched by file (the screen adds their FileName column itself).
+                    Press(UC, "BtnRefresh")
+                    brokers = CType(Find(Of GridControl)(UC, "GridBroker").DataSource, DataTable)
                 End Sub)
+        Assert.Contains("PHMCUS2", brokers.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qCPCode"))))
         Assert.Equal(0, blockedMessages)
         Assert.Equal("2", CStr(first.Select("qTrnCode = 'SP'")(0)("SettLeg")))
         Assert.Equal("0", CStr(first.Select("qTrnCode = 'TRN01'")(0)("SettLeg")))

@@ -219,7 +219,7 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionTrnByActive() As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByActive
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+            Return Filtered(New DsProEqtFo.FoEqtPositionTrnDataTable)
         End Function
 
         Public Function GetFoEqtPositionTrnByAll_F(ByVal Stock As String, ByVal OmnibusGroup As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByAll_F
@@ -248,7 +248,7 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionTrnByStockCode_Active(ByVal Stock As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByStockCode_Active
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(Stock))
+            Return Filtered(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(Stock))
         End Function
 
         Public Function GetFoEqtPositionTrnForTranApproval(ByVal CAClass As String, ByVal DtBizDate As Date) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnForTranApproval
