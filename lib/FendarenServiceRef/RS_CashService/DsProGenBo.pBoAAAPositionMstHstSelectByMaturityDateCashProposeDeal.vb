@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealRow)
 
             Public Sub New()
-                MyBase.New("pBoAAAPositionMstHstSelectByMaturityDateCashProposeDeal", "qStockCode", GetType(String), "ExchgRate", GetType(Decimal), "FoCshProposeAccruedValuation", GetType(String), "MaturityDate", GetType(DateTime), "PaymentEntityLoc", GetType(String), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "qBankAccNo", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qTrnCode", GetType(String))
+                MyBase.New("pBoAAAPositionMstHstSelectByMaturityDateCashProposeDeal", "qStockCode", GetType(String), "ExchgRate", GetType(Decimal), "FoCshProposeAccruedValuation", GetType(String), "MaturityDate", GetType(DateTime), "PaymentEntityLoc", GetType(String), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "qBankAccNo", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qMasterID", GetType(String), "qProductType", GetType(String), "qTrnCode", GetType(String))
             End Sub
 
             Public Function NewpBoAAAPositionMstHstSelectByMaturityDateCashProposeDealRow() As pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealRow

@@ -6,7 +6,7 @@ Namespace RS_RadarLoan
             Inherits FendarenDataTable(Of pvBoLonApplicationMstSdfRow)
 
             Public Sub New()
-                MyBase.New("pvBoLonApplicationMstSdf", "AmortPeriod", GetType(String), "AuthorizedAmt", GetType(Decimal), "IntPlus", GetType(Int32), "IntRate", GetType(Decimal), "IntType", GetType(String), "LastPymtDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "NextPymtDate", GetType(DateTime), "PymtFreq", GetType(String), "PymtStructure", GetType(String), "qBenchmarkCode", GetType(String), "qBorrowerCode", GetType(String), "qCurrencyCode", GetType(String))
+                MyBase.New("pvBoLonApplicationMstSdf", "AmortPeriod", GetType(String), "AuthorizedAmt", GetType(Decimal), "IntPlus", GetType(Decimal), "IntRate", GetType(Decimal), "IntType", GetType(String), "LastPymtDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "NextPymtDate", GetType(DateTime), "PymtFreq", GetType(String), "PymtStructure", GetType(String), "qBenchmarkCode", GetType(String), "qBorrowerCode", GetType(String), "qCurrencyCode", GetType(String))
             End Sub
 
             Public Function NewpvBoLonApplicationMstSdfRow() As pvBoLonApplicationMstSdfRow
@@ -39,11 +39,11 @@ Namespace RS_RadarLoan
                 End Set
             End Property
 
-            Public Property IntPlus As Integer
+            Public Property IntPlus As Decimal
                 Get
-                    Return GetValue(Of Integer)("IntPlus")
+                    Return GetValue(Of Decimal)("IntPlus")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("IntPlus") = value
                 End Set
             End Property

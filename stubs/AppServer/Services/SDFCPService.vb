@@ -346,7 +346,7 @@ Namespace Services
         End Function
 
         Public Function GetTrailerCommByDateAgentCommRankNCurr(ByVal EffectiveDate As Date, ByVal AgentCom As String, ByVal Rank As Integer, ByVal Currency As String) As DsProAgyBo._AgentTrailerCommSdfDataTable Implements ISDFCPService.GetTrailerCommByDateAgentCommRankNCurr
-            Return Filtered(New DsProAgyBo._AgentTrailerCommSdfDataTable, "EffectiveDate", EffectiveDate, "qAgentComCategory", AgentCom, "Rank", Rank)
+            Return Filtered(New DsProAgyBo._AgentTrailerCommSdfDataTable, "EffectiveDate", EffectiveDate, "qAgentComCategory", AgentCom, "Rank", Rank, "qCurrencyCode", Currency)
         End Function
 
         Public Function GetUTFFundHouseByCPCode(ByVal CPCode As String) As dsSDFCP.aaUTFFundHouseSdfDataTable Implements ISDFCPService.GetUTFFundHouseByCPCode
