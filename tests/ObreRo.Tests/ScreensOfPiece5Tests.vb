@@ -160,7 +160,7 @@ Public Class ScreensOfPiece5Tests
                                                      End Sub)
                     Press(UC, "btnNew")
                     Dim dt As DataTable = CType(Find(Of GridControl)(UC, "GridSecLending").DataSource, DataTable)
-                    listedFirst = dt.Select("qCPCode = 'CLA01'").Single()
+                    listedFirst = dt.Select("qCPCode = 'CLA01' AND qStockCode = '6888'").Single()
                     firstParcel = CStr(listedFirst("ParcelID"))
 
                     FocusRow(view, "ParcelID", firstParcel)
@@ -173,7 +173,7 @@ Public Class ScreensOfPiece5Tests
                     Dim action = CType(view.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
                     GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonPressed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(2))})
                     dt = CType(Find(Of GridControl)(UC, "GridSecLending").DataSource, DataTable)
-                    For Each row As DataRow In dt.Select("qCPCode = 'CLA01'")
+                    For Each row As DataRow In dt.Select("qCPCode = 'CLA01' AND qStockCode = '6888'")
                         listedAfterEdit.Add(CStr(row("ParcelID")) & "|" & CStr(row("TranType")) & "|" & CDec(row("UnitFaceValue")).ToString("0"))
                     Next
                 End Sub)

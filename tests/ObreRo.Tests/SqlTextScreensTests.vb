@@ -136,6 +136,10 @@ Public Class SqlTextScreensTests
             For Each row As DataRow In AppServer.Store.Table("FoEqtPositionTrn").Select("qManagerCode = '" & manager & "'")
                 row.Table.Rows.Remove(row)
             Next
+            ' the manager and broker of this test, without a path or details, would be listed by other screens
+            For Each row As DataRow In AppServer.Store.Table("aaAAAMngSdf").Select("qManagerCode = '" & manager & "'").Concat(AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode = '" & broker & "'"))
+                row.Table.Rows.Remove(row)
+            Next
         End Try
         Assert.Equal(managerCodes, managers.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qManagerCode"))).OrderBy(Function(c) c))
         Assert.Equal(brokerCodes, brokers.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qCPCode"))).OrderBy(Function(c) c))

@@ -43,8 +43,14 @@ Public Class StoppedJobsATests
         Assert.DoesNotContain(Messages, Function(m) m.StartsWith(FendarenMultilingual.Class_EN_US.Str_InvalidBroker))
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_AllocationCompletedSuccessfully, Messages)
         Dim saved As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = '" & group & "'", "qFundCode")
-        Assert.Equal({3000.0, 2000.0}, saved.Select(Function(r) CDbl(r("AlloQty"))).ToArray())
-        Assert.All(saved, Sub(r) Assert.Equal("BRK02", CStr(r("qCPCode"))))
+        Dim allocated As Double() = saved.Select(Function(r) CDbl(r("AlloQty"))).ToArray()
+        Dim brokers As String() = saved.Select(Function(r) CStr(r("qCPCode"))).ToArray()
+        ' the allocated orders of this test's stock would be listed by the broker confirmation and order screens
+        For Each row As DataRow In saved.Concat(AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & stock & "'")).Concat(AppServer.Store.Table("aaEqtSecurityPdf").Select("qStockCode = '" & stock & "'"))
+            row.Table.Rows.Remove(row)
+        Next
+        Assert.Equal({3000.0, 2000.0}, allocated)
+        Assert.All(brokers, Sub(b) Assert.Equal("BRK02", b))
     End Sub
 
 End Class

@@ -114,7 +114,7 @@ Namespace RS_RadarStock
         <OperationContract()>
         Function GetFoEqtPositionTrnByAll_F(ByVal Stock As String, ByVal OmnibusGroup As String) As DsProEqtFo.FoEqtPositionTrnDataTable
         <OperationContract()>
-        Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As Integer, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable
+        Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As String, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable
         <OperationContract()>
         Function GetFoEqtPositionTrnByMultipleStkTrnID(ByVal SelectedTranList As String) As DsProEqtFo.FoEqtPositionTrnDataTable
         <OperationContract()>

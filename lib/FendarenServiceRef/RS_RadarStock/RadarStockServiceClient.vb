@@ -228,7 +228,7 @@ Namespace RS_RadarStock
             Return Channel.GetFoEqtPositionTrnByAll_F(Stock, OmnibusGroup)
         End Function
 
-        Public Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As Integer, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByFundStockCP
+        Public Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As String, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByFundStockCP
             Return Channel.GetFoEqtPositionTrnByFundStockCP(qFundCode, qStockCode, CounterParty)
         End Function
 

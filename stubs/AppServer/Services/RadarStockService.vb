@@ -300,7 +300,7 @@ Namespace Services
             Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "Uploaded", "F", "qStockCode", KeyOrAll(If(Stock, "").Trim("%"c)), "OmnibusGrp", KeyOrAll(OmnibusGroup))
         End Function
 
-        Public Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As Integer, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByFundStockCP
+        Public Function GetFoEqtPositionTrnByFundStockCP(ByVal qFundCode As String, ByVal qStockCode As String, ByVal CounterParty As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByFundStockCP
             Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qFundCode", KeyOrAll(qFundCode), "qStockCode", qStockCode, "qCPCode", KeyOrAll(CounterParty))
         End Function
 
