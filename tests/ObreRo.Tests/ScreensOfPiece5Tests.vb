@@ -279,7 +279,9 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
         Assert.Empty(Messages)
         Assert.Equal("Daily Cash Balance", dialogTitle)
-        Assert.Equal("UDR_CASH_DAILY", rows(0))
+        ' the title, then the data source's columns and its rows: the cash flows of the fund chosen
+        Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC"}, rows.Take(2).ToArray())
+        Assert.Equal(AppServer.Store.Table("aaAAACashFlowTrn").Select("qFundCode = 'FUND01'").Select(Function(r) "FUND01|" & Convert.ToString(r("StockCurrency")) & "|" & Convert.ToString(r("AmountSC"))).OrderBy(Function(r) r), rows.Skip(2).OrderBy(Function(r) r))
     End Sub
     ' COMPLIANCE > Breach Approval: Browse lists the breaches of the chosen product type on the chosen
     ' trade date; another product type or another date lists none of them.
