@@ -160,7 +160,7 @@ Public Class ScreensOfPiece5Tests
                                                      End Sub)
                     Press(UC, "btnNew")
                     Dim dt As DataTable = CType(Find(Of GridControl)(UC, "GridSecLending").DataSource, DataTable)
-                    listedFirst = dt.Select("qCPCode = 'CLA01'").Single()
+                    listedFirst = dt.Select("qCPCode = 'CLA01' AND qStockCode = '6888'").Single()
                     firstParcel = CStr(listedFirst("ParcelID"))
 
                     FocusRow(view, "ParcelID", firstParcel)
@@ -173,7 +173,7 @@ Public Class ScreensOfPiece5Tests
                     Dim action = CType(view.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
                     GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonPressed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(2))})
                     dt = CType(Find(Of GridControl)(UC, "GridSecLending").DataSource, DataTable)
-                    For Each row As DataRow In dt.Select("qCPCode = 'CLA01'")
+                    For Each row As DataRow In dt.Select("qCPCode = 'CLA01' AND qStockCode = '6888'")
                         listedAfterEdit.Add(CStr(row("ParcelID")) & "|" & CStr(row("TranType")) & "|" & CDec(row("UnitFaceValue")).ToString("0"))
                     Next
                 End Sub)
@@ -279,7 +279,9 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
         Assert.Empty(Messages)
         Assert.Equal("Daily Cash Balance", dialogTitle)
-        Assert.Equal("UDR_CASH_DAILY", rows(0))
+        ' the title, then the data source's columns and its rows: the cash flows of the fund chosen
+        Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC"}, rows.Take(2).ToArray())
+        Assert.Equal(AppServer.Store.Table("aaAAACashFlowTrn").Select("qFundCode = 'FUND01'").Select(Function(r) "FUND01|" & Convert.ToString(r("StockCurrency")) & "|" & Convert.ToString(r("AmountSC"))).OrderBy(Function(r) r), rows.Skip(2).OrderBy(Function(r) r))
     End Sub
     ' COMPLIANCE > Breach Approval: Browse lists the breaches of the chosen product type on the chosen
     ' trade date; another product type or another date lists none of them.
