@@ -236,6 +236,10 @@ Public Class PortfolioAndTranServiceScreensTests
     <Fact>
     Public Sub HoldingMatchCustodianAndExcelColumnMappingAreSavedAndListedAgain()
         SignIn()
+        ' the two custodians' matching as the sample data has it, whatever ran before
+        For Each custodian As DataRow In AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode IN ('PHMCUS1', 'PHMCUS2')")
+            custodian("CommunicationMethod") = If(CStr(custodian("qCPCode")) = "PHMCUS1", "Manual", "PHM")
+        Next
         Dim UC As New ObreRo.UcRPPortHoldingMatch
         Dim first As DataTable = Nothing, again As DataTable = Nothing
         Dim blankKeptOpen As Boolean = False, shownFundCol As String = Nothing, custodianLocked As Boolean = False
