@@ -21,18 +21,8 @@ Public Class LookUpCodesBTests
         SignIn()
         Dim suffix As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         Dim issuer As String = "ISB" & suffix, agency As String = "AGB" & suffix
-        ' The test's own rating agency and its rank (the agency code table defined where the store has none).
-        Dim defs As DataTable = AppServer.Store.Table("_QuickCMB")
-        If defs.Select("Code = 'BNDRATINGAGENCYSDF'").Length = 0 Then
-            Dim def As DataRow = defs.NewRow()
-            def("Code") = "BNDRATINGAGENCYSDF"
-            def("TableName") = "aaBndRatingAgencySdf"
-            def("FieldList") = "Agency"
-            def("CaptionList") = "Rating Agency"
-            defs.Rows.Add(def)
-        End If
+        ' The test's own rating agency and its rank.
         Dim agencies As DataTable = AppServer.Store.Table("aaBndRatingAgencySdf")
-        If Not agencies.Columns.Contains("Agency") Then agencies.Columns.Add("Agency")
         Dim agencyRow As DataRow = agencies.NewRow()
         agencyRow("Agency") = agency
         agencies.Rows.Add(agencyRow)
@@ -45,30 +35,40 @@ Public Class LookUpCodesBTests
 
         Dim screen As New UCIssuerList
         Dim groups As List(Of String) = Nothing, listedAgencies As List(Of String) = Nothing
-        OpenTab(screen, "Issuer List", Sub()
-                                           WhenShown(Of FormIssuerGroupCode)(Sub(f)
-                                                                                 Find(Of TextEdit)(f, "txtIssuerCode").EditValue = issuer
-                                                                                 Find(Of TextEdit)(f, "txtIssuerName").EditValue = "Utility Issuer " & suffix
-                                                                                 PickFromList(f, "cmbIssuerGroupCode", "UTIL")
-                                                                                 groups = Listed(f, "cmbIssuerGroupCode")
-                                                                                 PickFromList(f, "cmbRating", agency)
-                                                                                 listedAgencies = Listed(f, "cmbRating")
-                                                                                 PickFromList(f, "cmbRank", "1")
-                                                                                 Find(Of CalcEdit)(f, "calShareholdersFund").EditValue = 1500000D
-                                                                                 Answers.Enqueue(DialogResult.Yes)
-                                                                                 Press(f, "BtnOK")
-                                                                                 Answers.Clear()
-                                                                             End Sub)
-                                           screen.GridUC1.BtnNew1.PerformClick()
-                                       End Sub)
+        Dim saved As DataRow
+        Try
+            OpenTab(screen, "Issuer List", Sub()
+                                               WhenShown(Of FormIssuerGroupCode)(Sub(f)
+                                                                                     Find(Of TextEdit)(f, "txtIssuerCode").EditValue = issuer
+                                                                                     Find(Of TextEdit)(f, "txtIssuerName").EditValue = "Utility Issuer " & suffix
+                                                                                     PickFromList(f, "cmbIssuerGroupCode", "UTIL")
+                                                                                     groups = Listed(f, "cmbIssuerGroupCode")
+                                                                                     PickFromList(f, "cmbRating", agency)
+                                                                                     listedAgencies = Listed(f, "cmbRating")
+                                                                                     PickFromList(f, "cmbRank", "1")
+                                                                                     Find(Of CalcEdit)(f, "calShareholdersFund").EditValue = 1500000D
+                                                                                     Answers.Enqueue(DialogResult.Yes)
+                                                                                     Press(f, "BtnOK")
+                                                                                     Answers.Clear()
+                                                                                 End Sub)
+                                               screen.GridUC1.BtnNew1.PerformClick()
+                                           End Sub)
+            saved = AppServer.Store.Table("aaAAAIssuerSdf").Select("qIssuerCode = '" & issuer & "'").Single()
+            Assert.Equal("UTIL", CStr(saved("qIssuerGrpCode")))
+            Assert.Equal(agency, CStr(saved("Rating")))
+            Assert.Equal("1", CStr(saved("qRank")))
+        Finally
+            ' the test's agency, rank and issuer would show on the other issuer screens
+            agencies.Rows.Remove(agencyRow)
+            ranks.Rows.Remove(rankRow)
+            For Each row As DataRow In AppServer.Store.Table("aaAAAIssuerSdf").Select("qIssuerCode = '" & issuer & "'")
+                row.Table.Rows.Remove(row)
+            Next
+        End Try
         Assert.Contains("UTIL", groups)
         Assert.Contains("GOV", groups)
         Assert.Contains(agency, listedAgencies)
         Assert.Contains("New Issuer Added.", Messages)
-        Dim saved As DataRow = AppServer.Store.Table("aaAAAIssuerSdf").Select("qIssuerCode = '" & issuer & "'").Single()
-        Assert.Equal("UTIL", CStr(saved("qIssuerGrpCode")))
-        Assert.Equal(agency, CStr(saved("Rating")))
-        Assert.Equal("1", CStr(saved("qRank")))
     End Sub
 
     ' UTF > UTF Order Grouping: the process group look-up (UTFPROCESSGROUP) lists the process groups;
