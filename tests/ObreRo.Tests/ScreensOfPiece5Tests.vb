@@ -279,7 +279,7 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
         Assert.Empty(Messages)
         Assert.Equal("Daily Cash Balance", dialogTitle)
-        Assert.Equal("UDR_CASH_DAILY", rows(0))
+        Assert.Contains("FUND01|MYR|1", rows)
     End Sub
     ' COMPLIANCE > Breach Approval: Browse lists the breaches of the chosen product type on the chosen
     ' trade date; another product type or another date lists none of them.
