@@ -8,7 +8,7 @@ Imports Microsoft.Data.Sqlite
 ''' Runs the SQL text of RunQuery, GetDynamicData, RunAction and the paging procedure: the store tables
 ''' that the text names are copied into an in-memory SQLite database, the T-SQL forms the screens use are
 ''' mapped (TOP n, ISNULL, CONVERT and CAST, DATEDIFF, DATEADD, DATEPART, LEN, CHARINDEX, LEFT, RIGHT, +
-''' joining text, dbo., WITH (NOLOCK), N'...', INFORMATION_SCHEMA.COLUMNS) by registered functions and
+''' joining text, dbo., WITH (NOLOCK), N'...', INFORMATION_SCHEMA.COLUMNS, fn_GetListArray) by registered functions and
 ''' small rewrites, and a change the text makes to a table goes back into the store. Dates are kept as
 ''' yyyy-MM-dd HH:mm:ss and a date column compares as a date with any date literal; text compares
 ''' without case and trailing spaces, as the server's collation does.
@@ -204,6 +204,11 @@ Public Module SqlEngine
                 ' (the sample funds carry no company, and every user sees every fund)
                 Blank(tokens, i, Closing(tokens, [next]))
                 tokens(i) = "aaAAAFundSdf"
+            ElseIf IsWord(tokens(i)) AndAlso [next] >= 0 AndAlso tokens([next]) = "(" AndAlso tokens(i).Equals("fn_GetListArray", StringComparison.OrdinalIgnoreCase) Then
+                ' (the items of a comma-separated list, one row each in column Item)
+                Dim closes As Integer = Closing(tokens, [next])
+                tokens(i) = "(WITH RECURSIVE ListItems(Item, Rest) AS (SELECT NULL, "
+                tokens(closes) = ") || ',' UNION ALL SELECT substr(Rest, 1, instr(Rest, ',') - 1), substr(Rest, instr(Rest, ',') + 1) FROM ListItems WHERE Rest <> '') SELECT trim(Item) AS Item FROM ListItems WHERE trim(Item) <> '')"
             End If
         Next
     End Sub

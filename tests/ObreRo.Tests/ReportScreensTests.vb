@@ -352,4 +352,30 @@ Public Class ReportScreensTests
             Assert.Equal({"190000", "259500"}, listed("TB", "DebitAmt"))
         End Using
     End Sub
+    ' REPORT > Excel Report 2, Export Report (Bloomberg pricing): the unit trust funds' latest prices up to
+    ' the date fill the shipped template's code sheet, each fund's Bloomberg code looked up by formula
+    ' (none known here: left blank), and the workbook is saved where the screen names it.
+    <Fact>
+    Public Sub BloombergExportWritesTheFundsPricesWorkbook()
+        SignIn()
+        Dim UC As New ObreRo.UCRRExcelReport2
+        Dim saved As String = IO.Path.GetFullPath("C:/Program Files/OnePortFolio/Report/Rpt_Bloomberg.xls")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(saved))
+        IO.File.Delete(saved)
+        OpenTab(UC, "Excel Report 2", Sub()
+                                          Find(Of DevExpress.XtraTab.XtraTabControl)(UC, "XtraTabControl1").SelectedTabPage = Find(Of DevExpress.XtraTab.XtraTabPage)(UC, "XtraTabPage2")
+                                          Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpPriceValDate").DateTime = New Date(2026, 12, 14)
+                                          Press(UC, "btnExpBloomberg")
+                                      End Sub)
+        Assert.Empty(Messages)
+        Using fs As New IO.FileStream(saved, IO.FileMode.Open, IO.FileAccess.Read)
+            Dim book As New NPOI.HSSF.UserModel.HSSFWorkbook(fs)
+            Dim sheet = book.GetSheet("BbCode")
+            Dim rows As New List(Of String)
+            For r = 1 To sheet.LastRowNum
+                rows.Add(String.Join("|", Enumerable.Range(0, 7).Select(Function(c) If(sheet.GetRow(r)?.GetCell(c), "").ToString())))
+            Next
+            Assert.StartsWith("14-Dec-2026||Asia Pacific Unit Trust Fund|MYR|0.8125|", rows(0))
+        End Using
+    End Sub
 End Class

@@ -176,14 +176,14 @@ Namespace Microsoft.Office.Interop.Excel
         ''' Setting a two-dimensional array fills the cells from it; any other value goes into every cell.</summary>
         Public Property Value As Object
             Get
-                If Row1 = Row2 AndAlso Col1 = Col2 Then Return Sheet.GetValue(Row1, Col1)
+                If Row1 = Row2 AndAlso Col1 = Col2 Then Return Sheet.GetResult(Row1, Col1)
                 Dim used = Sheet.UsedRange
                 Dim rows = Math.Max(1, Math.Min(Row2, Math.Max(used.Row2, Row1)) - Row1 + 1)
                 Dim cols = Math.Max(1, Math.Min(Col2, Math.Max(used.Col2, Col1)) - Col1 + 1)
                 Dim arr = Array.CreateInstance(GetType(Object), New Integer() {rows, cols}, New Integer() {1, 1})
                 For r = 1 To rows
                     For c = 1 To cols
-                        arr.SetValue(Sheet.GetValue(Row1 + r - 1, Col1 + c - 1), r, c)
+                        arr.SetValue(Sheet.GetResult(Row1 + r - 1, Col1 + c - 1), r, c)
                     Next
                 Next
                 Return arr
@@ -221,9 +221,10 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
-        ''' <summary>Formulas are kept as written and not calculated.</summary>
+        ''' <summary>A formula is kept as written; Value reads its result.</summary>
         Public Property Formula As Object
             Get
+                If Row1 = Row2 AndAlso Col1 = Col2 Then Return Sheet.GetValue(Row1, Col1)
                 Return Value
             End Get
             Set(v As Object)
@@ -233,6 +234,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public Property FormulaR1C1 As Object
             Get
+                If Row1 = Row2 AndAlso Col1 = Col2 Then Return Sheet.GetValue(Row1, Col1)
                 Return Value
             End Get
             Set(v As Object)
@@ -242,7 +244,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public ReadOnly Property Text As Object
             Get
-                Dim v = Sheet.GetValue(Row1, Col1)
+                Dim v = Sheet.GetResult(Row1, Col1)
                 Return If(v Is Nothing, "", v.ToString())
             End Get
         End Property

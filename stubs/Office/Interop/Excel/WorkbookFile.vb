@@ -124,32 +124,48 @@ Namespace Microsoft.Office.Interop.Excel
                     wb.Write(fs)
                 End Using
             Else
-                Using wb As New XLWorkbook()
-                    For Each ws As Worksheet In book.Sheets
-                        Dim dest = wb.AddWorksheet(ws.Name)
-                        For Each kv In ws.Values
-                            Dim r = 0, c = 0
-                            Worksheet.SplitKey(kv.Key, r, c)
-                            Dim v = kv.Value
-                            Dim cell = dest.Cell(r, c)
-                            If TypeOf v Is Date Then
-                                cell.Value = CDate(v)
-                            ElseIf TypeOf v Is Boolean Then
-                                cell.Value = CBool(v)
-                            ElseIf IsNumber(v) Then
-                                cell.Value = CDbl(v)
-                            ElseIf IsFormula(v) Then
-                                cell.FormulaA1 = CStr(v).Substring(1).Trim()
-                            Else
-                                cell.Value = v.ToString()
-                            End If
-                        Next
-                        If ws.Visible <> XlSheetVisibility.xlSheetVisible Then dest.Visibility = XLWorksheetVisibility.Hidden
-                    Next
+                Using wb = ToClosedXml(book)
                     wb.SaveAs(fileName)
                 End Using
             End If
         End Sub
+
+        ''' <summary>The workbook's sheets as a ClosedXML workbook (formulas as formulas).</summary>
+        Private Shared Function ToClosedXml(book As Workbook) As XLWorkbook
+            Dim wb As New XLWorkbook()
+            For Each ws As Worksheet In book.Sheets
+                Dim dest = wb.AddWorksheet(ws.Name)
+                For Each kv In ws.Values
+                    Dim r = 0, c = 0
+                    Worksheet.SplitKey(kv.Key, r, c)
+                    Dim v = kv.Value
+                    Dim cell = dest.Cell(r, c)
+                    If TypeOf v Is Date Then
+                        cell.Value = CDate(v)
+                    ElseIf TypeOf v Is Boolean Then
+                        cell.Value = CBool(v)
+                    ElseIf IsNumber(v) Then
+                        cell.Value = CDbl(v)
+                    ElseIf IsFormula(v) Then
+                        cell.FormulaA1 = CStr(v).Substring(1).Trim()
+                    Else
+                        cell.Value = v.ToString()
+                    End If
+                Next
+                If ws.Visible <> XlSheetVisibility.xlSheetVisible Then dest.Visibility = XLWorksheetVisibility.Hidden
+            Next
+            Return wb
+        End Function
+
+        ''' <summary>The value of a cell: a formula's result as ClosedXML calculates it over the workbook's
+        ''' cells (an error value reads as its text, e.g. "#N/A"); any other value as kept.</summary>
+        Friend Shared Function Result(book As Workbook, sheet As Worksheet, row As Integer, column As Integer) As Object
+            Dim v = sheet.GetValue(row, column)
+            If Not IsFormula(v) Then Return v
+            Using wb = ToClosedXml(book)
+                Return ClosedXmlValue(Calculated(wb.Worksheet(sheet.Name).Cell(row, column)))
+            End Using
+        End Function
 
         ''' <summary>Text written as "=..." is a formula: the file gets it as one, for Excel to calculate.</summary>
         Private Shared Function IsFormula(v As Object) As Boolean

@@ -30,6 +30,11 @@ Namespace Microsoft.Office.Interop.Excel
             Return v
         End Function
 
+        ''' <summary>The cell's value as Excel shows it: a formula gives its result.</summary>
+        Friend Function GetResult(row As Integer, column As Integer) As Object
+            Return WorkbookFile.Result(m_Book, Me, row, column)
+        End Function
+
         Friend Sub SetValue(row As Integer, column As Integer, value As Object)
             If TypeOf value Is Excel.Range Then value = CType(value, Excel.Range).Value
             If value Is Nothing OrElse TypeOf value Is DBNull OrElse (TypeOf value Is String AndAlso CStr(value) = "") Then
