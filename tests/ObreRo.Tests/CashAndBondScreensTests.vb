@@ -70,8 +70,17 @@ Public Class CashAndBondScreensTests
         SignIn()
         Dim shown As New ObreRo.UCRBConfirmationLetter
         Dim source As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
-        OpenTab(shown, "Bond Confirmation Letter", Sub() source = CType(CType(AllControls(shown).First(Function(c) c.Name = "CrystalReportViewer"), Object).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument))
+        Dim viewerText As String = Nothing
+        OpenTab(shown, "Bond Confirmation Letter", Sub()
+                                                       Dim viewer As Control = AllControls(shown).First(Function(c) c.Name = "CrystalReportViewer")
+                                                       source = CType(CType(viewer, Object).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                                       viewerText = AllControls(viewer).OfType(Of TextBox)().First().Text
+                                                   End Sub)
         Assert.Empty(Messages)
+        ' what the viewer shows: the layout and the company and user it is run for (the screen picks no trade)
+        Assert.Contains("File: Report/CrBndConfirmation.rpt", viewerText)
+        Assert.Contains(" = " & ObreRo.MdlGlobalVariable.g_CurrentCompanyID & Environment.NewLine, viewerText)
+        Assert.EndsWith(" = admin", viewerText.TrimEnd())
         Assert.Equal("Report/CrBndConfirmation.rpt", source.FilePath)
         Assert.Equal(ObreRo.MdlGlobalVariable.g_CurrentCompanyID, CStr(source.ParameterFields.Item(0).CurrentValues.ToString()))
         Assert.Equal("admin", CStr(source.ParameterFields.Item(1).CurrentValues.ToString()))

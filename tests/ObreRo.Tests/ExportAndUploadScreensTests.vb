@@ -58,7 +58,7 @@ Public Class ExportAndUploadScreensTests
         Assert.Single(mails)
         Dim mail As String = IO.File.ReadAllText(mails(0))
         Dim sReport As String = PdfText(Attachment(mail, "DealingInstruction.pdf"))
-        Assert.Contains("(Report: ReportCrDealingInstruction)", sReport)
+        Assert.Contains("(Report: CrDealingInstruction)", sReport)
         Assert.Contains("= BRK01)", sReport)
         Assert.Contains("= MGR01)", sReport)
         Assert.Contains("= admin)", sReport)
