@@ -360,8 +360,7 @@ Public Class ReportScreensTests
         SignIn()
         Dim UC As New ObreRo.UCRRExcelReport2
         Dim saved As String = IO.Path.GetFullPath("C:/Program Files/OnePortFolio/Report/Rpt_Bloomberg.xls")
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(saved))
-        IO.File.Delete(saved)
+        If IO.File.Exists(saved) Then IO.File.Delete(saved)
         OpenTab(UC, "Excel Report 2", Sub()
                                           Find(Of DevExpress.XtraTab.XtraTabControl)(UC, "XtraTabControl1").SelectedTabPage = Find(Of DevExpress.XtraTab.XtraTabPage)(UC, "XtraTabPage2")
                                           Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpPriceValDate").DateTime = New Date(2026, 12, 14)

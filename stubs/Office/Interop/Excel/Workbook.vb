@@ -63,6 +63,9 @@ Namespace Microsoft.Office.Interop.Excel
                 sFile &= If(isXls, ".xls", ".xlsx")
             End If
             sFile = System.IO.Path.GetFullPath(sFile)
+            ' a folder of the program's install on Windows (C:\Program Files\...) is a folder under the working
+            ' folder here, made when first written to
+            System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(sFile))
             WorkbookFile.Write(sFile, Me)
             FullName = sFile
             Name = System.IO.Path.GetFileName(sFile)
