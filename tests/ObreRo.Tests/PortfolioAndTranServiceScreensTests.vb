@@ -236,67 +236,74 @@ Public Class PortfolioAndTranServiceScreensTests
     <Fact>
     Public Sub HoldingMatchCustodianAndExcelColumnMappingAreSavedAndListedAgain()
         SignIn()
-        ' the two custodians' matching as the sample data has it, whatever ran before
-        For Each custodian As DataRow In AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode IN ('PHMCUS1', 'PHMCUS2')")
-            custodian("CommunicationMethod") = If(CStr(custodian("qCPCode")) = "PHMCUS1", "Manual", "PHM")
-        Next
-        Dim UC As New ObreRo.UcRPPortHoldingMatch
-        Dim first As DataTable = Nothing, again As DataTable = Nothing
-        Dim blankKeptOpen As Boolean = False, shownFundCol As String = Nothing, custodianLocked As Boolean = False
-        Dim afterNew As List(Of String) = Nothing
-        OpenTab(UC, "Portfolio Holding Match",
-                Sub()
-                    WhenShown(Of ObreRo.FormPHMCustodian)(
-                        Sub(f)
-                            first = CType(f.GridControl1.DataSource, DataTable).Copy()
-                            Dim codes As List(Of String) = Listed(first, "qCPCode")
-                            f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS1"), "PHM", True)
-                            f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS2"), "PHM", False)
-                            Press(f, "BtnSave")
-                        End Sub)
-                    Press(UC, "BtnBroker")
-                    WhenShown(Of ObreRo.FormPHMCustodian)(Sub(f) again = CType(f.GridControl1.DataSource, DataTable).Copy())
-                    Press(UC, "BtnBroker")
-                    WhenShown(Of ObreRo.FormPHMExcelColumn)(
-                        Sub(f)
-                            WhenShown(Of ObreRo.FormPHMExcelColList)(
-                                Sub(c)
-                                    c.CmbCPCode.SetMyValue("PHMCUS1")
-                                    c.TxtExtFundCol.EditValue = "B"
-                                    c.TxtExtStockCol.EditValue = "C"
-                                    Press(c, "BtnSave")
-                                    blankKeptOpen = c.Visible
-                                    c.TxtExtUFVCol.EditValue = "F"
-                                    Press(c, "BtnSave")
-                                End Sub)
-                            f.GridUC1._ToolBar.Items("BtnNew1").PerformClick()
-                            Dim grid As DataTable = CType(f.GridUC1._Grid.DataSource, DataTable)
-                            afterNew = Listed(grid, "qCPCode")
-                            f.GridUC1._GridView.FocusedRowHandle = afterNew.IndexOf("PHMCUS2")
-                            WhenShown(Of ObreRo.FormPHMExcelColList)(
-                                Sub(c)
-                                    shownFundCol = c.TxtExtFundCol.Text
-                                    custodianLocked = Not c.CmbCPCode.Enabled
-                                    c.TxtExtUFVCol.EditValue = "K"
-                                    Press(c, "BtnSave")
-                                End Sub)
-                            f.GridUC1._ToolBar.Items("ToolStripButton3").PerformClick()
-                        End Sub)
-                    Press(UC, "BtnExcelCol")
-                End Sub)
-        Assert.Equal("False", CStr(first.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
-        Assert.Equal("True", CStr(first.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
-        Assert.Empty(first.Select("qCPCode = 'PHMCUS3'"))
-        Assert.Equal("True", CStr(again.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
-        Assert.Equal("False", CStr(again.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
-        Assert.Equal("Manual", CStr(AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode = 'PHMCUS3'")(0)("CommunicationMethod")))
-        Assert.True(blankKeptOpen)
-        Assert.Contains("PHMCUS1", afterNew)
-        Assert.Equal("D", shownFundCol)
-        Assert.True(custodianLocked)
-        Dim mapped As DataRow() = AppServer.Store.Table("BoAAAPHMExcelCol").Select("qCPCode IN ('PHMCUS1', 'PHMCUS2')", "qCPCode")
-        Assert.Equal({"B", "C", "F"}, {CStr(mapped(0)("ExtFundCodeCol")), CStr(mapped(0)("ExtStockCodeCol")), CStr(mapped(0)("ExtUFVCol"))})
-        Assert.Equal({"D", "E", "K"}, {CStr(mapped(1)("ExtFundCodeCol")), CStr(mapped(1)("ExtStockCodeCol")), CStr(mapped(1)("ExtUFVCol"))})
+        ' the two custodians' matching as the sample data has it, before the test and after it
+        Dim sampleMatching As Action = Sub()
+                                           For Each custodian As DataRow In AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode IN ('PHMCUS1', 'PHMCUS2')")
+                                               custodian("CommunicationMethod") = If(CStr(custodian("qCPCode")) = "PHMCUS1", "Manual", "PHM")
+                                           Next
+                                       End Sub
+        sampleMatching()
+        Try
+            Dim UC As New ObreRo.UcRPPortHoldingMatch
+            Dim first As DataTable = Nothing, again As DataTable = Nothing
+            Dim blankKeptOpen As Boolean = False, shownFundCol As String = Nothing, custodianLocked As Boolean = False
+            Dim afterNew As List(Of String) = Nothing
+            OpenTab(UC, "Portfolio Holding Match",
+                    Sub()
+                        WhenShown(Of ObreRo.FormPHMCustodian)(
+                            Sub(f)
+                                first = CType(f.GridControl1.DataSource, DataTable).Copy()
+                                Dim codes As List(Of String) = Listed(first, "qCPCode")
+                                f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS1"), "PHM", True)
+                                f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS2"), "PHM", False)
+                                Press(f, "BtnSave")
+                            End Sub)
+                        Press(UC, "BtnBroker")
+                        WhenShown(Of ObreRo.FormPHMCustodian)(Sub(f) again = CType(f.GridControl1.DataSource, DataTable).Copy())
+                        Press(UC, "BtnBroker")
+                        WhenShown(Of ObreRo.FormPHMExcelColumn)(
+                            Sub(f)
+                                WhenShown(Of ObreRo.FormPHMExcelColList)(
+                                    Sub(c)
+                                        c.CmbCPCode.SetMyValue("PHMCUS1")
+                                        c.TxtExtFundCol.EditValue = "B"
+                                        c.TxtExtStockCol.EditValue = "C"
+                                        Press(c, "BtnSave")
+                                        blankKeptOpen = c.Visible
+                                        c.TxtExtUFVCol.EditValue = "F"
+                                        Press(c, "BtnSave")
+                                    End Sub)
+                                f.GridUC1._ToolBar.Items("BtnNew1").PerformClick()
+                                Dim grid As DataTable = CType(f.GridUC1._Grid.DataSource, DataTable)
+                                afterNew = Listed(grid, "qCPCode")
+                                f.GridUC1._GridView.FocusedRowHandle = afterNew.IndexOf("PHMCUS2")
+                                WhenShown(Of ObreRo.FormPHMExcelColList)(
+                                    Sub(c)
+                                        shownFundCol = c.TxtExtFundCol.Text
+                                        custodianLocked = Not c.CmbCPCode.Enabled
+                                        c.TxtExtUFVCol.EditValue = "K"
+                                        Press(c, "BtnSave")
+                                    End Sub)
+                                f.GridUC1._ToolBar.Items("ToolStripButton3").PerformClick()
+                            End Sub)
+                        Press(UC, "BtnExcelCol")
+                    End Sub)
+            Assert.Equal("False", CStr(first.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
+            Assert.Equal("True", CStr(first.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
+            Assert.Empty(first.Select("qCPCode = 'PHMCUS3'"))
+            Assert.Equal("True", CStr(again.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
+            Assert.Equal("False", CStr(again.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
+            Assert.Equal("Manual", CStr(AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode = 'PHMCUS3'")(0)("CommunicationMethod")))
+            Assert.True(blankKeptOpen)
+            Assert.Contains("PHMCUS1", afterNew)
+            Assert.Equal("D", shownFundCol)
+            Assert.True(custodianLocked)
+            Dim mapped As DataRow() = AppServer.Store.Table("BoAAAPHMExcelCol").Select("qCPCode IN ('PHMCUS1', 'PHMCUS2')", "qCPCode")
+            Assert.Equal({"B", "C", "F"}, {CStr(mapped(0)("ExtFundCodeCol")), CStr(mapped(0)("ExtStockCodeCol")), CStr(mapped(0)("ExtUFVCol"))})
+            Assert.Equal({"D", "E", "K"}, {CStr(mapped(1)("ExtFundCodeCol")), CStr(mapped(1)("ExtStockCodeCol")), CStr(mapped(1)("ExtUFVCol"))})
+        Finally
+            sampleMatching()
+        End Try
     End Sub
 
     ' PORTFOLIO > Setting > Strategy Wizard (SDFTranService): the models are listed with their stocks
