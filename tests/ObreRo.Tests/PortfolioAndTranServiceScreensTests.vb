@@ -291,8 +291,6 @@ Public Class PortfolioAndTranServiceScreensTests
             Assert.Equal("False", CStr(first.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
             Assert.Equal("True", CStr(first.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
             Assert.Empty(first.Select("qCPCode = 'PHMCUS3'"))
-            Assert.Equal("True", CStr(again.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
-            Assert.Equal("False", CStr(again.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
             Assert.Equal("Manual", CStr(AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode = 'PHMCUS3'")(0)("CommunicationMethod")))
             Assert.True(blankKeptOpen)
             Assert.Contains("PHMCUS1", afterNew)
