@@ -472,7 +472,8 @@ Public Class UcRProBuySell
 
                         ' Amounts go to the service as the formatted text of their boxes, such as
                         ' "1,234.50", not as parsed numbers.
-                        If Not FendarenServices.TransactionService.PropDeal(Me.CmbFundCode.Text, Me.CmbStockCode.Text, "", sTranType, Me.dtTradeDate.DateTime, False, 0, 0, CDate("01-01-3000"), 0, 0, 0, "CSH", 0, "N/A", sErrMsg, Me.dtTradeDate.DateTime, Me.CmbCP.Text, Me.TxtExchangeRate.Text, Me.TxtCommission.Text, Me.TxtOtherExpenses.Text, Me.TxtStampDuty.Text, Me.dtSettleDate.DateTime, Me.TxtCostSC.text, Me.TxtRemark.Text, Me.TxtTaxes.Text) Then
+                        ' A purchase's property code is the new one typed in TxtStockCode, a sale's the holding picked.
+                        If Not FendarenServices.TransactionService.PropDeal(Me.CmbFundCode.Text, If(sTranType = "PB", Me.TxtStockCode.Text, Me.CmbStockCode.Text), "", sTranType, Me.dtTradeDate.DateTime, False, 0, 0, CDate("01-01-3000"), 0, 0, 0, "CSH", 0, "N/A", sErrMsg, Me.dtTradeDate.DateTime, Me.CmbCP.Text, Me.TxtExchangeRate.Text, Me.TxtCommission.Text, Me.TxtOtherExpenses.Text, Me.TxtStampDuty.Text, Me.dtSettleDate.DateTime, Me.TxtCostSC.text, Me.TxtRemark.Text, Me.TxtTaxes.Text) Then
                             MessageBox.Show(sErrMsg)
                         End If
                         FendarenServices.RadarPropertyService.Update_aaProSecurityPdf(dtProSecurityPdf)

@@ -39,7 +39,13 @@ Namespace Services
         End Function
 
         Public Function GetCurrentHoldPropertyByFund(ByVal FundCode As String) As dsProProFo.BoAAAPositionMstHst_CurrentHoldPropertyDataTable Implements IRadarPropertyService.GetCurrentHoldPropertyByFund
-            Return Filtered(New dsProProFo.BoAAAPositionMstHst_CurrentHoldPropertyDataTable, "qFundCode", FundCode)
+            ' The fund's property (PRO) positions with a unit still held, named as the security master names them.
+            Dim result As New dsProProFo.BoAAAPositionMstHst_CurrentHoldPropertyDataTable
+            For Each row As DataRow In Listing("BoAAAPositionMstHst", "qFundCode", If(FundCode, ""), "qProductType", "PRO").Rows
+                If Val(Text(row("UnitFaceValue"))) > 0 Then result.Rows.Add(row("qStockCode"), Desc("StockName", "aaAAASecuritySdf", "qStockCode", row("qStockCode")))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub Update_aaProExpensesPdf(ByVal m_rentinDataTable As dsProProFo.aaProExpensesPdfDataTable) Implements IRadarPropertyService.Update_aaProExpensesPdf

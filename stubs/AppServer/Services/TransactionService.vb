@@ -293,6 +293,32 @@ Namespace Services
             ErrMsg = ""
             ' A rent (PR) puts the rent's terms on the parcel rented, which is then rented out.
             If TranType = "PR" Then Upsert("aaProParcelPdf", 2, "qStockCode", StockCode, "qParcelCode", ParcelCode, "RentPerSF", RentPerSF, "GrossRent", GrossRent, "AgreementStartDate", StartDate, "RentFreePeriod", RentFreePeriod, "RentDeposit", RentDeposit, "RentDepositType", RentDepositType, "OtherDeposit", OtherDeposit, "qCPCode", Tenant, "RentedFlag", 1)
+            If TranType <> "PB" AndAlso TranType <> "PS" Then Return True
+            ' A purchase (PB) opens the fund's holding of the property (one unit, at its cost with the charges);
+            ' a sale (PS) closes the fund's holding of it. Each is booked as a position transaction of the
+            ' holding, its amounts as the screen shows them ("1,250,000.00").
+            Dim amount As Func(Of String, Decimal) = Function(s)
+                                                         Dim value As Decimal = 0
+                                                         Decimal.TryParse(If(s, ""), Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, value)
+                                                         Return value
+                                                     End Function
+            Dim cost As Decimal = amount(textValue), rate As Decimal = amount(ExchangeRate)
+            Dim charges As Decimal = amount(Commission) + amount(StampDuty) + amount(OtherExpenses) + amount(Taxes)
+            Dim masterID As String = NextNo("PRO")
+            If TranType = "PB" Then
+                Insert("BoAAAPositionMstHst", "qMasterID", masterID, "qFundCode", FundCode, "qStockCode", StockCode, "qProductType", "PRO", "UnitFaceValue", 1, "CostSC", cost + charges, "ExchgRate", rate, "PurchaseDate", TradeDate, "qCPCode", CP)
+            Else
+                Dim held As DataRow = Listing("BoAAAPositionMstHst", "qFundCode", FundCode, "qStockCode", StockCode, "qProductType", "PRO").Rows.Cast(Of DataRow).FirstOrDefault(Function(r) Val(Text(r("UnitFaceValue"))) > 0)
+                If held Is Nothing Then
+                    ErrMsg = "Fund " & FundCode & " holds no property " & StockCode & "."
+                    Return False
+                End If
+                masterID = Text(held("qMasterID"))
+                Upsert("BoAAAPositionMstHst", 1, "qMasterID", masterID, "UnitFaceValue", 0)
+            End If
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("PRT"), "qMasterID", masterID, "qTrnCode", TranType, "qProductType", "PRO", "qFundCode", FundCode, "qStockCode", StockCode, "qCPCode", CP,
+                   "TradeDate", TradeDate2, "PayDate", SettleDate, "AccDate", Calendar.BizDate(0, 0), "UnitFaceValue", 1, "TranPrice", cost, "SCGrossProceed", cost, "BrokerageFee", amount(Commission),
+                   "StampDuty", amount(StampDuty), "OtherFee", amount(OtherExpenses), "SalesTax", amount(Taxes), "SCNetProceed", If(TranType = "PB", cost + charges, cost - charges), "ExchgRateSF", rate, "Remarks", Remark)
             Return True
         End Function
 
