@@ -253,7 +253,8 @@ Public Class PortfolioAndTranServiceScreensTests
                         WhenShown(Of ObreRo.FormPHMCustodian)(
                             Sub(f)
                                 first = CType(f.GridControl1.DataSource, DataTable).Copy()
-                                Dim codes As List(Of String) = Listed(first, "qCPCode")
+                                ' the grid lists the custodians by BIC code: rows are addressed in its order
+                                Dim codes As List(Of String) = Column(f.GridViewBroker, "qCPCode")
                                 f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS1"), "PHM", True)
                                 f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS2"), "PHM", False)
                                 Press(f, "BtnSave")
@@ -291,6 +292,8 @@ Public Class PortfolioAndTranServiceScreensTests
             Assert.Equal("False", CStr(first.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
             Assert.Equal("True", CStr(first.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
             Assert.Empty(first.Select("qCPCode = 'PHMCUS3'"))
+            Assert.Equal("True", CStr(again.Select("qCPCode = 'PHMCUS1'")(0)("PHM")))
+            Assert.Equal("False", CStr(again.Select("qCPCode = 'PHMCUS2'")(0)("PHM")))
             Assert.Equal("Manual", CStr(AppServer.Store.Table("aaAAACounterPartySdf").Select("qCPCode = 'PHMCUS3'")(0)("CommunicationMethod")))
             Assert.True(blankKeptOpen)
             Assert.Contains("PHMCUS1", afterNew)
