@@ -93,7 +93,25 @@ Namespace Services
         End Function
 
         Public Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal arg5 As Integer) As DsProGenBo.sp_ClientViewListingDataTable Implements ITransactionService.GetClientViewListing
-            Return ListRows(New DsProGenBo.sp_ClientViewListingDataTable, "qFundCode", KeyOrAll(FundCode), "qProductType", KeyOrAll(ProductType))
+            ' The holding lines (stored rows) of the funds the principal is tagged to, of the fund and product type
+            ' asked; level 1 gives one row a fund, its lines summed, and the other level the lines themselves.
+            Dim funds As String() = PrincipalFunds(PrincipalCode)
+            Dim lines As DsProGenBo.sp_ClientViewListingDataTable = RowsWhere(New DsProGenBo.sp_ClientViewListingDataTable, Function(r) (funds Is Nothing OrElse funds.Contains(Text(r("FundCode")), StringComparer.OrdinalIgnoreCase)) AndAlso Matches(r, {"FundCode", KeyOrAll(FundCode), "ProductType", KeyOrAll(ProductType)}))
+            If arg5 <> 1 Then Return lines
+            Dim result As New DsProGenBo.sp_ClientViewListingDataTable
+            For Each fund In lines.Rows.Cast(Of DataRow).GroupBy(Function(r) Text(r("FundCode")))
+                Dim first As DataRow = fund.First()
+                result.Rows.Add(first("AgentCode"), first("AgentName"), fund.Key, first("FundName"), first("PriceCurr"), DBNull.Value, DBNull.Value, DBNull.Value,
+                                fund.Sum(Function(r) CDec(ToType(r("TotalCost"), GetType(Decimal)))), fund.Sum(Function(r) CDec(ToType(r("TotalUnit"), GetType(Decimal)))), fund.Sum(Function(r) CDec(ToType(r("TotalValue"), GetType(Decimal)))))
+            Next
+            result.AcceptChanges()
+            Return result
+        End Function
+
+        ''' <summary>The funds the principal is tagged to; Nothing (any fund) where no principal is given.</summary>
+        Private Function PrincipalFunds(ByVal principal As String) As String()
+            If KeyOrAll(principal) Is Nothing Then Return Nothing
+            Return Table("aaAAAAmlaTaggingSdf").Select().Where(Function(r) Same(r("Principal"), principal.Trim())).Select(Function(r) Text(r("qFundCode"))).Distinct().ToArray()
         End Function
 
         Public Function GetClientViewTrans(ByVal FundCode As String, ByVal AgentCode As String, ByVal StockCode As String, ByVal ProductCode As String) As DsProGenBo.sp_ClientViewTransDataTable Implements ITransactionService.GetClientViewTrans
@@ -148,7 +166,16 @@ Namespace Services
         End Function
 
         Public Function GetLstTrnByProductTypeNPrincipal(ByVal ProductType As String, ByVal PrincipalCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetLstTrnByProductTypeNPrincipal
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qProductType", KeyOrAll(ProductType))
+            ' The transactions of the principal's funds of that product type, the latest first.
+            Dim funds As String() = PrincipalFunds(PrincipalCode)
+            Dim result As DsProGenBo.BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qProductType", KeyOrAll(ProductType))
+            Dim latest As List(Of Object()) = result.Select("", "AccDate DESC").Where(Function(r) funds Is Nothing OrElse funds.Contains(Text(r("qFundCode")), StringComparer.OrdinalIgnoreCase)).Select(Function(r) r.ItemArray).ToList()
+            result.Rows.Clear()
+            For Each values As Object() In latest
+                result.Rows.Add(values)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetMstSBLByStock(ByVal SecCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements ITransactionService.GetMstSBLByStock
