@@ -202,9 +202,12 @@ Namespace Services
             Dim result As DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable = WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable, "qFundCode", AllOr(qFundCode), "qValDate", ValDate.Date)
             ' LastValDate: the fund's latest pricing date before this one (none: the date itself).
             If Not result.Columns.Contains("LastValDate") Then result.Columns.Add("LastValDate", GetType(Date))
+            ' FundName: the fund's name.
+            If Not result.Columns.Contains("FundName") Then result.Columns.Add("FundName", GetType(String))
             For Each row As DataRow In result.Rows
                 Dim earlier = PlainRows("BoAAAUPricingTrn", "qFundCode", row("qFundCode")).Rows.Cast(Of DataRow).Select(Function(r) CDate(ToType(r("qValDate"), GetType(Date)))).Where(Function(d) d < ValDate.Date)
                 row("LastValDate") = If(earlier.Any(), earlier.Max(), ValDate.Date)
+                If Text(row("FundName")) = "" Then row("FundName") = Desc("FundName", "aaAAAFundSdf", "qFundCode", Text(row("qFundCode")))
             Next
             result.AcceptChanges()
             Return result
