@@ -213,10 +213,18 @@ Public Class ScreensOfPiece8Tests
         SignIn()
         Dim ucTemp As New UcUTFClientView
         Tab(ucTemp, "Client View Screen", Sub()
-                                              Find(Of Control)(ucTemp, "CmbPrincipalCode").Text = "P0001"
+                                              PickFromList(ucTemp, "CmbPrincipalCode", "P0001")
                                               Press(ucTemp, "BtnSearch")
                                               Assert.Equal("Ahmad", Find(Of Control)(ucTemp, "lblPrincipalNameD").Text)
                                               Assert.Equal("LOW", Find(Of Control)(ucTemp, "lblFendarenD").Text)
+                                              Assert.Equal("2026-01-02", Find(Of Control)(ucTemp, "lblAccInceptionD").Text)
+                                              ' The last transaction is the latest of the principal's funds (FUND03 and FUND93);
+                                              ' the list gives one row a fund, its holding lines summed (2,000 + 1,000 units).
+                                              Assert.Equal("FUND03", Find(Of Control)(ucTemp, "LblFundD").Text)
+                                              Dim grid As GridControl = Find(Of GridControl)(ucTemp, "grpEnquiry")
+                                              Assert.Equal(New String() {"FUND03"}, Column(grid, "FundCode").ToArray())
+                                              Assert.Equal(3000D, CDec(CType(grid.DataSource, DataTable).Rows(0)("TotalUnit")))
+                                              Assert.Empty(Messages)
                                           End Sub)
     End Sub
 
@@ -355,6 +363,10 @@ Public Class ScreensOfPiece8Tests
         Tab(ucTemp, "GL Asset Fin. Grouping", Sub()
                                                   Click(ucTemp, "btnSaveAssetFinGrp")
                                                   Assert.Contains("No changes to save.", Messages)
+                                                  ' A stored group lists its stored link ticked (GL01 - ASSETA01 in RPTGRP01).
+                                                  Find(Of BaseEdit)(ucTemp, "cmbFinGrp3").EditValue = "RPTGRP01"
+                                                  Dim stored As GridControl = Find(Of GridControl)(ucTemp, "gcGLAssetFinGrp")
+                                                  Assert.Equal("True", Column(stored, "ASSETA01 - Investments")(Column(stored, "qGLCode").IndexOf("GL01")))
                                                   ' Group and GL category 6: only the 6xxxxx codes, none linked to the new group yet
                                                   ' (610000 - 001 is linked only in group P8OTHER).
                                                   Find(Of BaseEdit)(ucTemp, "cmbFinGrp3").EditValue = group

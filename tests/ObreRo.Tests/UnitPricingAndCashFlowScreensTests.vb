@@ -46,14 +46,18 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal(MainMdl.MYLanguage.Str_NoRecordFound, Messages.Last())
     End Sub
 
-    ' UNIT PRICING > U.P. Input Limit: Input opens the limit entry; without a fund it is refused and
-    ' stays open, with one the limit row is saved.
+    ' UNIT PRICING > U.P. Input Limit: Search lists the limits of the business date it opens on; Input
+    ' opens the limit entry; without a fund it is refused and stays open, with one the limit row is saved.
     <Fact>
     Public Sub UnitInputLimitIsSavedFromTheInputDialog()
         SignIn()
         Dim UC As New ObreRo.UcRUPUnitInputLimit
         Dim stayedOpen As Boolean = False
+        Dim listedOnOpening As List(Of String) = Nothing
         OpenTab(UC, "U.P. Input Limit ", Sub()
+                                             ' Opened on the business date, Search lists that day's limits.
+                                             Press(UC, "BtnSearch")
+                                             listedOnOpening = ListedIn(UC.GridUPInput, "qFundCode")
                                              UC.dtValueDate.DateTime = New Date(2026, 11, 20)
                                              WhenShown(Of ObreRo.FormUnitPricingUnitInputRec)(Sub(f)
                                                                                                   Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsCreated").EditValue = 1000
@@ -67,6 +71,7 @@ Public Class UnitPricingAndCashFlowScreensTests
                                              Press(UC, "BtnInput")
                                          End Sub)
         Assert.True(stayedOpen)
+        Assert.Equal(New String() {"FUND05"}, listedOnOpening.ToArray())
         Dim saved As DataRow = StoreRow("BoAAAUPricingInputTrnLimit", "qFundCode = 'FUND02'")
         Assert.Equal(New Date(2026, 11, 20), CDate(saved("qValDate")).Date)
         Assert.Equal(1000D, CDec(saved("UnitsCreated")))
