@@ -194,6 +194,11 @@ Namespace Services
         End Function
 
         Public Function SaveSODEODAdHocSdf(ByVal DTS As dsSDFSODEOD.pBoAAASODEODAdHocSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements ISDFSODEODService.SaveSODEODAdHocSdf
+            ' The rows sent (accepted by the caller) replace the process type's script list.
+            Delete(DTS.TableName, "qProcessTypeID", ProcessTypeID)
+            For Each row As DataRow In DTS.Rows
+                row.SetAdded()
+            Next
             Save(DTS)
             Return True
         End Function
