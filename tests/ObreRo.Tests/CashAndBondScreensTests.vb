@@ -103,14 +103,17 @@ Public Class CashAndBondScreensTests
     End Sub
 
     ' PORTFOLIO > Cash Deal Entry: the screen opens clean; Save with the fields empty asks nothing and
-    ' saves nothing; a back-dated placement works out its interest (1,000,000 at 3.65% for 30 days of
-    ' a 365-day year) and, answered Yes, reaches the server with it and the screen is cleared.
+    ' saves nothing; the financial institution and money market type are picked from their lists, and
+    ' the settlement currency left gives the fund's custodian for it and its fee; a back-dated
+    ' placement works out its interest (1,000,000 at 3.65% for 30 days of a 365-day year) and,
+    ' answered Yes, reaches the server with it and the screen is cleared.
     <Fact>
     Public Sub CashDealEntryWorksOutTheInterestOfABackDatedPlacementAndSavesIt()
         SignIn()
         Dim uc As New ObreRo.UCRCBoCashDealEntry
         Dim remark As String = "S5A placement " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim onOpen As String() = Nothing, afterEmptySave As String() = Nothing, interest As String = Nothing, amountAfter As String = Nothing
+        Dim fiListed As Integer = 0, mmTypes As String() = Nothing, custodian As String = Nothing
         OpenTab(uc, "Placement Entry", Sub()
                                            onOpen = Messages.ToArray()
                                            Press(uc, "btnSave")
@@ -118,9 +121,13 @@ Public Class CashAndBondScreensTests
                                            Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
                                            Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND01")
                                            Find(Of ComboBoxEdit)(uc, "CmdTranCode").SelectedIndex = 0
-                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbFI").SetMyValue("CPP5")
-                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbMMType").SetMyValue("FDP")
+                                           PickFromList(uc, "CmbFI", "CPP5", Controls.ButtonPredefines.Combo)
+                                           fiListed = CType(Find(Of LookUpEdit)(uc, "CmbFI").Properties.DataSource, DataTable).Rows.Count
+                                           PickFromList(uc, "cmbMMType", "FDP", Controls.ButtonPredefines.Combo)
+                                           mmTypes = CType(Find(Of LookUpEdit)(uc, "cmbMMType").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qCshType"))).ToArray()
                                            Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSettCur").SetMyValue("MYR")
+                                           GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(uc, "cmbSettCur"), {EventArgs.Empty})
+                                           custodian = Find(Of TextEdit)(uc, "txtCustodianCode").Text & " " & Find(Of TextEdit)(uc, "txtCustodianFee").Text
                                            Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSourceBankAcc").SetMyValue("S5A-ACC-01")
                                            Find(Of DateEdit)(uc, "dtTradeDate").DateTime = bizDate.AddDays(-30)
                                            Find(Of DateEdit)(uc, "dtMaturityDate").DateTime = bizDate
@@ -134,6 +141,9 @@ Public Class CashAndBondScreensTests
                                        End Sub)
         Assert.Empty(onOpen)
         Assert.Empty(afterEmptySave)
+        Assert.Equal(AppServer.Store.Table("aaCshCounterPartyPdf").Rows.Count, fiListed)
+        Assert.Equal({"FDP"}, mmTypes)
+        Assert.Equal("CUST01 0.00", custodian)
         Assert.Equal(3000D, CDec(interest))
         Assert.Contains(ObreRo.MainMdl.MYLanguage.Str_RecordSaved, Messages)
         Assert.Equal("", amountAfter)
