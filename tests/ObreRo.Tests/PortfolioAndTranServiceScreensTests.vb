@@ -68,6 +68,8 @@ Public Class PortfolioAndTranServiceScreensTests
     ' COMPLIANCE > Compliance Approval > Dealer Additional Limit Approval (LimitEngineService): the
     ' requests of the business date are listed; one with no remarks is kept when the user declines to
     ' save without them; an approved one gives the dealer the additional limit and leaves the list.
+    ' The sample request of 2 January 2026 is listed for that date, can only be rejected there, and
+    ' rejected leaves the list, the mail for its dealer addressed to the dealer.
     <Fact>
     Public Sub DealerAdditionalLimitApprovalGivesTheDealerTheLimitAndDropsTheRequest()
         SignIn()
@@ -80,6 +82,7 @@ Public Class PortfolioAndTranServiceScreensTests
         Dim UC As New ObreRo.UcRADALApproval
         Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
         Dim flagWithoutRemarks As String = Nothing
+        Dim sampleListed As List(Of String) = Nothing, sampleAfter As List(Of String) = Nothing, approveOnSampleDate As Boolean = True, approvedMessages As String() = Nothing
         OpenTab(UC, "Dealer Additional Limit Approval",
                 Sub()
                     Dim view As GridView = ViewOf(UC, "GridControl")
@@ -92,11 +95,33 @@ Public Class PortfolioAndTranServiceScreensTests
                     Answers.Enqueue(DialogResult.Yes)
                     Press(UC, "btnApprove")
                     after = Column(view, "qBreachID")
+
+                    Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtTradeDate").DateTime = New Date(2026, 1, 2)
+                    Press(UC, "btnList")
+                    sampleListed = Column(view, "qBreachID")
+                    approveOnSampleDate = Find(Of Button)(UC, "btnApprove").Enabled
+                    view.FocusedRowHandle = sampleListed.IndexOf("BR00000002")
+                    approvedMessages = Messages.ToArray()
+                    Messages.Clear()
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnReject")
+                    sampleAfter = Column(view, "qBreachID")
                 End Sub)
+        Dim sample As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select("qBreachID = 'BR00000002'")(0)
+        Dim sampleFlag As String = CStr(sample("ApprovalFlag"))
+        sample("ApprovalFlag") = "P"
+        sample.AcceptChanges()
+        Assert.Equal({"BR00000002"}, sampleListed.ToArray())
+        Assert.False(approveOnSampleDate)
+        Assert.Equal("C", sampleFlag)
+        Assert.Empty(sampleAfter)
+        Assert.Equal(FendarenMultilingual.Class_EN_US.Str_DealerAdditionalLimitRejected, Messages(1))
+        ' the mail goes to the dealer's address (the sample company has no mail host set, which the program reports)
+        Assert.DoesNotContain(Messages, Function(m) m.Contains("e-mail address"))
         Assert.Contains("DA" & stamp, before)
         Assert.Contains("DB" & stamp, before)
         Assert.Equal("P", flagWithoutRemarks)
-        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_DealerAdditionalLimitApproved, Messages)
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_DealerAdditionalLimitApproved, approvedMessages)
         Dim approved As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select("qBreachID = 'DA" & stamp & "'")(0)
         Assert.Equal("A", CStr(approved("ApprovalFlag")))
         Assert.Equal("admin", CStr(approved("ApprovedBy")))

@@ -301,8 +301,9 @@ Public Class ScreensOfPiece5Tests
 
                     productType.SelectedIndex = 0
                     Press(UC, "btnBrowse")
-                    Assert.Equal({"BR00000002"}, Listed(view, "qBreachID").ToArray())
+                    Assert.Equal(0, view.RowCount)
 
+                    productType.SelectedIndex = 3
                     tradeDate.DateTime = New Date(2026, 1, 5)
                     Press(UC, "btnBrowse")
                     Assert.Equal(0, view.RowCount)
