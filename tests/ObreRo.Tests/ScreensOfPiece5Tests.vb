@@ -530,7 +530,8 @@ Public Class ScreensOfPiece5Tests
     End Sub
 
     ' CASH > Money Market Report Printing: Load lists each fund's cash flow for the business date, with
-    ' the cash available and the closing bank balance.
+    ' the cash available and the closing bank balance. On the placement page, Load lists the placements
+    ' with the financial institution chosen, with their principal and interest and the interest due.
     <Fact>
     Public Sub MoneyMarketReportLoadsTheFundsCashFlow()
         SignIn()
@@ -542,6 +543,19 @@ Public Class ScreensOfPiece5Tests
                     Dim funds As List(Of String) = Listed(view, "qFundCode")
                     Assert.Equal(145000.0, CDbl(view.GetRowCellValue(funds.IndexOf("FUND01"), "CashAvailable")))
                     Assert.Equal(35000.0, CDbl(view.GetRowCellValue(funds.IndexOf("FUND02"), "ClosingBankBalance")))
+
+                    Find(Of TabControl)(UC, "TCPlacement").SelectedIndex = 1
+                    Find(Of RadioButton)(UC, "rbBroker").Checked = True
+                    Dim fi As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFI")
+                    Dim placements As GridView = ViewOf(UC, "GCPlacement")
+                    fi.EditValue = "BRK01"
+                    Press(UC, "btnLoadPlacement")
+                    Assert.Equal({"FUND02"}, Listed(placements, "qFundCode").ToArray())
+                    Assert.Equal(20002D, CDec(placements.GetRowCellValue(0, "CalPI")))
+                    Assert.Equal(219.18D, CDec(placements.GetRowCellValue(0, "CalIntDue")))
+                    fi.EditValue = "CUST01"
+                    Press(UC, "btnLoadPlacement")
+                    Assert.Equal({"FUND01", "FUND05", "FUND05"}, Listed(placements, "qFundCode").OrderBy(Function(t) t).ToArray())
                 End Sub)
         Assert.Empty(Messages)
     End Sub

@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of rptCshPlacementSlipToTrusteeRow)
 
             Public Sub New()
-                MyBase.New("rptCshPlacementSlipToTrustee", "qCPCode", GetType(String), "TrusteeCode", GetType(String), "Adjustment", GetType(String), "CPAccNo", GetType(String), "CPName", GetType(String), "CalIntDue", GetType(String), "CalPI", GetType(String), "CalWithInj", GetType(String), "CshTypeDesc", GetType(String), "DealerKeyInBy", GetType(String), "FI", GetType(String), "FaceValue", GetType(Decimal), "FundName", GetType(String), "InterestRM", GetType(String), "InterestRate", GetType(Decimal), "MaturityDate", GetType(DateTime), "MaturityPrinciple", GetType(String), "Rate", GetType(Decimal), "SettleGroup", GetType(String), "SourceBankAccNo", GetType(String), "SourceBankAccNum", GetType(String), "SourceBankCode", GetType(String), "Tenor", GetType(Decimal), "TradeDate", GetType(DateTime), "qFundCode", GetType(String))
+                MyBase.New("rptCshPlacementSlipToTrustee", "qCPCode", GetType(String), "TrusteeCode", GetType(String), "Adjustment", GetType(String), "CPAccNo", GetType(String), "CPName", GetType(String), "CshTypeDesc", GetType(String), "DealerKeyInBy", GetType(String), "FaceValue", GetType(Decimal), "FundName", GetType(String), "InterestRM", GetType(Decimal), "MaturityDate", GetType(DateTime), "MaturityPrinciple", GetType(Decimal), "Rate", GetType(Decimal), "SettleGroup", GetType(String), "SourceBankAccNo", GetType(String), "SourceBankCode", GetType(String), "Tenor", GetType(Decimal), "TradeDate", GetType(DateTime), "qFundCode", GetType(String))
             End Sub
 
             Public Function NewrptCshPlacementSlipToTrusteeRow() As rptCshPlacementSlipToTrusteeRow

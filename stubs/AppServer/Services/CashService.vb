@@ -39,18 +39,18 @@ Namespace Services
         End Sub
 
         Public Function DownloadAllSettledMaturity(ByVal g_CurrentCompanyID As String, ByVal TradeDate As Date, ByVal Fund As String, ByVal U_ID As String) As DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable Implements ICashService.DownloadAllSettledMaturity
-            Return Filtered(New DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable, "qCompanyID", g_CurrentCompanyID, "TradeDate", TradeDate, "U_ID", U_ID)
+            Return Filtered(New DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable, "qCompanyID", g_CurrentCompanyID, "TradeDate", TradeDate, "qFundCode", Fund, "U_ID", U_ID)
         End Function
 
         Public Function DownloadMaturity(ByVal Currency As String, ByVal BizDate As Date, ByVal BizDate2 As Date, ByVal LazBizDate As Date, ByVal SecDesc As String, ByVal FundCode As String, ByVal Trustee As String, ByVal U_ID As String) As DataTable Implements ICashService.DownloadMaturity
-            ' The maturing placements of the currency (and fund, when one is given), amounts, flag and dates typed.
+            ' The maturing placements of the currency (and fund and financial institution, when given), amounts, flag and dates typed.
             Dim result As DataTable = Table("BoCshPositionMstHst").Clone()
             For Each column As DataColumn In result.Columns
                 If {"UnitFaceValue", "TranIncome", "TranYTM", "BufferAbsolute", "BufferPercentage", "CshTrnAccruedValuation"}.Contains(column.ColumnName) Then column.DataType = GetType(Decimal)
                 If column.ColumnName = "SettFlag" Then column.DataType = GetType(Integer)
                 If column.ColumnName.EndsWith("Date") Then column.DataType = GetType(Date)
             Next
-            Return Filtered(result, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode)
+            Return Filtered(result, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc)
         End Function
 
         Public Function DownloadMaturityProposeDeal(ByVal g_CurrentCompanyID As String, ByVal ValueDate As Date, ByVal StringValue As String) As DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable Implements ICashService.DownloadMaturityProposeDeal

@@ -222,7 +222,8 @@ Namespace Services
         End Function
 
         Public Function getDataForRptCshPlacementSlip(ByVal Trustee As String, ByVal FI As String, ByVal PrintPageFlagPlacement As String, ByVal arg3 As String) As dsProCshFo.rptCshPlacementSlipToTrusteeDataTable Implements IRadarCashService.getDataForRptCshPlacementSlip
-            Return FilteredFrom("FoCshPositionTrn", New dsProCshFo.rptCshPlacementSlipToTrusteeDataTable)
+            ' The placements with the trustee and the financial institution chosen ("%%" any).
+            Return FilteredFrom("FoCshPositionTrn", New dsProCshFo.rptCshPlacementSlipToTrusteeDataTable, "TrusteeCode", AllOr(Trustee), "qCPCode", AllOr(FI))
         End Function
 
         Public Function GetFoCshBufferSettingByFundCode(ByVal qFundCode As String) As DsProCshFo.FoCshBufferSettingSdfDataTable Implements IRadarCashService.GetFoCshBufferSettingByFundCode
