@@ -76,12 +76,13 @@ Public Class UnitPricingAndCashFlowScreensTests
 
     ' CASH > Settled Maturity Adjustment: Download lists the settled maturities of the trade date as
     ' magnitudes with their total; an adjusted income replaces the income in the total and, confirmed,
-    ' is saved as the placement's income and settle amount; saving with nothing ticked is refused.
+    ' is saved as the placement's income and settle amount; saving with nothing ticked is refused. With
+    ' a fund chosen (its text selected, as picking it leaves it) only that fund's are listed.
     <Fact>
     Public Sub SettledMaturityAdjustmentSavesTheAdjustedIncome()
         SignIn()
         Dim UC As New ObreRo.UCRCSettlementAdjForMaturity
-        Dim listed As DataTable = Nothing
+        Dim listed As DataTable = Nothing, ofFund As DataTable = Nothing
         Dim totalAfterEdit As Decimal
         OpenTab(UC, "Settled Maturity Adjustment", Sub()
                                                        Press(UC, "btnSaveAdjustment")
@@ -94,7 +95,13 @@ Public Class UnitPricingAndCashFlowScreensTests
                                                        UC.GridView1.SetRowCellValue(row, "Selection", True)
                                                        Answers.Enqueue(DialogResult.Yes)
                                                        Press(UC, "btnSaveAdjustment")
+                                                       UC.cmbFundCode.SetMyValue("FUND02")
+                                                       UC.cmbFundCode.Focus()
+                                                       UC.cmbFundCode.SelectAll()
+                                                       Press(UC, "btnLoadAll")
+                                                       ofFund = CType(UC.GridControl1.DataSource, DataTable).Copy()
                                                    End Sub)
+        Assert.Equal({"S5DMAT02"}, ofFund.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qEventTrxID"))).ToArray())
         Assert.Equal(MainMdl.MYLanguage.Str_NoRowSelectedContent, Messages.First())
         Assert.Equal({"S5DMAT01", "S5DMAT02"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qEventTrxID"))).OrderBy(Function(x) x).ToArray())
         Assert.Equal(102500D, CDec(listed.Select("qEventTrxID = 'S5DMAT01'")(0)("Total")))
