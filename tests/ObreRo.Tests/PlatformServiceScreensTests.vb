@@ -280,7 +280,7 @@ Public Class PlatformServiceScreensTests
         AppServer.Store.Insert("FoCTMMapStockPdf", "qExtCode", "MYL1155OO004", "qLocalCode", "1155", "SourceType", "ISIN")
         Dim oUC As New UCRPOmgeoAdapter
         Dim statusFlag As String = Nothing
-        Dim afterSend As List(Of String) = Nothing
+        Dim afterSend As List(Of String) = Nothing, sampleFace As String = Nothing
         OpenTab(oUC, "Omgeo Adapter", Sub()
                                           Dim tabs As DevExpress.XtraTab.XtraTabControl = Find(Of DevExpress.XtraTab.XtraTabControl)(oUC, "XtraTabStatus")
                                           tabs.SelectedTabPage = tabs.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "XtraTabPageTrade")
@@ -289,6 +289,9 @@ Public Class PlatformServiceScreensTests
                                           Dim trades As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(oUC, "GridControlTrades").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                           Dim listed As List(Of String) = Enumerable.Range(0, trades.RowCount).Select(Function(i) Convert.ToString(trades.GetRowCellValue(i, "qBndTrnID"))).ToList()
                                           Assert.Contains(tradeID, listed)
+                                          ' the sample trades waiting: new (MF) and failed at their first send (FN), with their figures
+                                          Assert.Contains("J39BNDTRN02", listed)
+                                          sampleFace = Convert.ToString(trades.GetRowCellValue(listed.IndexOf("J39BNDTRN01"), "FaceValue"))
                                           trades.FocusedRowHandle = listed.IndexOf(tradeID)
                                           trades.SelectRow(listed.IndexOf(tradeID))
                                           Answers.Enqueue(DialogResult.Yes)
@@ -303,6 +306,7 @@ Public Class PlatformServiceScreensTests
         Assert.Contains("Selected trades successfully sent to Omgeo CTM", Messages)
         Assert.DoesNotContain(tradeID, afterSend)
         Assert.Equal("Pending Response(New)", statusFlag)
+        Assert.Equal(1000000D, CDec(sampleFace))
         Assert.Equal("RN", CStr(StoreRows("FoBndPositionTrn", "qBndTrnID", tradeID).Single()("OmgeoFlag")))
     End Sub
 

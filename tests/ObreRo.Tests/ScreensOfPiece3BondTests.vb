@@ -68,12 +68,17 @@ Public Class ScreensOfPiece3BondTests
 
     ' ---- Front office batch upload ----
 
+    ' The upload folder (company setting FOBatchUpload) holds the sample sheet of EQTUPLOAD for
+    ' 1 Dec 2026: on today's value date every source is listed with no file and the upload refused;
+    ' on the sheet's day its trades are counted, and the source ticked uploads them as equity orders
+    ' waiting to be sent to the matching platform.
     <Fact>
-    Public Sub FoBatchUploadListsTheSourcesAndRefusesToUploadAMissingFile()
+    Public Sub FoBatchUploadListsTheSourcesAndUploadsTheSheetOfTheValueDate()
         SignIn()
         Dim oUC As New UcRPFOBatchUpload
+        Dim before As String() = AppServer.Store.Table("FoEqtPositionTrn").Select().Select(Function(r) Convert.ToString(r("qStkTrnID"))).ToArray()
+        Dim listed As List(Of String) = Nothing, totals As List(Of String) = Nothing, done As String = Nothing
         Tab(oUC, "FO Batch Upload", Sub()
-                                        ' No upload folder set up here: every source is listed with no file for the value date.
                                         Press(oUC, "BtnRefresh")
                                         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "GridControl1").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                         Dim sources As List(Of String) = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qSourceID"))).ToList()
@@ -85,7 +90,30 @@ Public Class ScreensOfPiece3BondTests
                                         Messages.Clear()
                                         Press(oUC, "BtnUpload")
                                         Assert.Equal({"File Not Found For BRKFILE!"}, Messages.ToArray())
+                                        Find(Of DateEdit)(oUC, "dtValueDate").DateTime = New Date(2026, 12, 1)
+                                        Press(oUC, "BtnRefresh")
+                                        listed = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "FileName"))).ToList()
+                                        totals = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "Total"))).ToList()
+                                        view.FocusedRowHandle = 0
+                                        view.SetRowCellValue(0, "Select", True)
+                                        Messages.Clear()
+                                        Press(oUC, "BtnUpload")
+                                        done = Convert.ToString(view.GetRowCellValue(0, "TotalDone"))
                                     End Sub)
+        Dim uploaded As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select().Where(Function(r) Not before.Contains(Convert.ToString(r("qStkTrnID")))).ToArray()
+        Try
+            Assert.Equal({"FO_EQTUPLOAD_20261201.XLSX", "File Not Found"}, listed)
+            Assert.Equal({"2", "0"}, totals)
+            Assert.Equal({"Equity Upload Succesful"}, Messages.ToArray())
+            Assert.Equal("2", done)
+            Assert.Equal({"FUND01/1155/SP/5000/BRK02/MF", "FUND02/5347/SS/2000/BRK02/MF"},
+                         uploaded.Select(Function(r) String.Join("/", r("qFundCode"), r("qStockCode"), r("qTrnCode"), CDec(r("OrderQty")).ToString("0"), r("qCPCode"), r("OmgeoFlag"))).OrderBy(Function(x) x).ToArray())
+            Assert.Equal(New Date(2026, 12, 3), CDate(uploaded(0)("SettleDate")).Date)
+        Finally
+            For Each row As DataRow In uploaded
+                AppServer.Store.Delete("FoEqtPositionTrn", "qStkTrnID", row("qStkTrnID"))
+            Next
+        End Try
     End Sub
 
     ' ---- Bond edit / reversal wizard ----

@@ -6,7 +6,7 @@ Namespace RS_OmgeoAdapter
             Inherits FendarenDataTable(Of FoEqtPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("FoEqtPositionTrn", "qFundCode", GetType(String), "qStockCode", GetType(String), "OmgeoFlag", GetType(String))
+                MyBase.New("FoEqtPositionTrn", "qFundCode", GetType(String), "qStockCode", GetType(String), "OmgeoFlag", GetType(String), "OrderGrpID", GetType(String), "qOrderID", GetType(String), "TradeDate", GetType(DateTime), "AlloQty", GetType(Decimal), "AlloPrice", GetType(Decimal), "ExchgRateSF", GetType(Decimal), "BrokerageFee", GetType(Decimal), "ClearingFee", GetType(Decimal), "StampDuty", GetType(Double), "OtherFee", GetType(Decimal), "VAT", GetType(Decimal), "GSTRevCharge", GetType(Double), "qCPCode", GetType(String), "SettCurrency", GetType(String), "SettleDate", GetType(DateTime))
             End Sub
 
             Public Function NewFoEqtPositionTrnRow() As FoEqtPositionTrnRow

@@ -6,7 +6,7 @@ Namespace RS_OmgeoAdapter
             Inherits FendarenDataTable(Of FoBndPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("FoBndPositionTrn", "qBndTrnID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "OmgeoFlag", GetType(String))
+                MyBase.New("FoBndPositionTrn", "qBndTrnID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "OmgeoFlag", GetType(String), "qBndOrderID", GetType(String), "qTrnCode", GetType(String), "ValueDate", GetType(DateTime), "PayDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "FaceValue", GetType(Decimal), "Price", GetType(Decimal), "Yield", GetType(Decimal), "qCPCode", GetType(String), "Cost", GetType(Decimal), "Proceed", GetType(Decimal), "SettCurrency", GetType(String), "LCD", GetType(DateTime), "NCD", GetType(DateTime), "AccInt", GetType(Decimal))
             End Sub
 
             Public Function NewFoBndPositionTrnRow() As FoBndPositionTrnRow
