@@ -275,6 +275,7 @@ Public Module LimitStore
             Dim stock As String = If(Text(row("qStockCode")), "")
             If fund = "" OrElse stock = "" OrElse fund = "N/A" OrElse stock = "N/A" Then
                 row("MatchStatus") = "ME"
+                row("DiffCheck") = extUFV
             Else
                 Dim holding As DataTable = StoreRows("BoAAAPositionMstHst", "qFundCode", fund, "qStockCode", stock)
                 If holding.Rows.Count = 0 OrElse Not holding.Columns.Contains("UnitFaceValue") Then
