@@ -230,6 +230,34 @@ Public Class UtfScreensTests
         Dim matched = StoreRows("FoUTFPositionTrn", "qUTFOrderID = 'UTFM5-01'")
         Assert.All(matched, Sub(r) Assert.Equal("F", CStr(r("Uploaded"))))
         Assert.Equal(1000D, CDec(matched.Single(Function(r) CStr(r("qUTFTrnID")) = "UTFM5T2")("TranUnit")))
+
+        ' An order stored as grouped, with no stock name, transaction group or settle date of its
+        ' own: the listing of orders (Order mode) names its stock and group and leaves out the
+        ' switch leg, and the order picked lists its transaction settling on its value date.
+        AppServer.Store.Insert("FoUTFPositionTrn", "qUTFTrnID", "UTFM39T1", "qUTFOrderID", "UTFM39-01", "qCPCode", "FH39", "qStockCode", "UTF001", "qFundCode", "FUND01", "qTrnCode", "UP",
+                               "TradeDate", #6/12/2031#, "ValueDate", #6/12/2031#, "TranUnit", 900D, "GrossProceed", 990D, "NetInvAmt", 990D, "Uploaded", "A")
+        AppServer.Store.Insert("FoUTFPositionTrn", "qUTFTrnID", "UTFM39T2", "qUTFOrderID", "UTFM39-02", "qCPCode", "FH39", "qStockCode", "UTF001", "qFundCode", "FUND01", "qTrnCode", "UO",
+                               "TradeDate", #6/12/2031#, "ValueDate", #6/12/2031#, "TranUnit", 100D, "Uploaded", "A")
+        Dim ucUTFMatch2 As New ObreRo.UcUTFMatching
+        Dim orders As List(Of String) = Nothing, stockName As String = Nothing, group As String = Nothing, settle As Date
+        OpenTab(ucUTFMatch2, "UTF Matching", Sub()
+                                                 Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFMatch2, "cmbCPCode").SetMyValue("FH39")
+                                                 WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
+                                                                                              Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
+                                                                                              orders = ListedIn(rows, "qUTFOrderID")
+                                                                                              stockName = ListedIn(rows, "StockName").Single()
+                                                                                              group = ListedIn(rows, "TrnGroup").Single()
+                                                                                              Press(f, "btnEdit")
+                                                                                          End Sub)
+                                                 Press(ucUTFMatch2, "btnSearch")
+                                                 listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(ucUTFMatch2, "Grid_Data"), "qUTFTrnID")
+                                                 settle = Find(Of DevExpress.XtraEditors.DateEdit)(ucUTFMatch2, "dtpSettleDate").DateTime
+                                             End Sub)
+        Assert.Equal({"UTFM39-01"}, orders.ToArray())
+        Assert.Equal("Asia Pacific Unit Trust", stockName)
+        Assert.Equal("Purchase", group)
+        Assert.Equal({"UTFM39T1"}, listed.ToArray())
+        Assert.Equal(#6/12/2031#, settle)
     End Sub
 
     ' UTF > UTF Matching Edit: the matched order picked from the listing is listed; Save with no row

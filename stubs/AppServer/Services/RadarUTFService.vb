@@ -267,19 +267,44 @@ Namespace Services
         End Function
 
         Public Function GetUTFFOListing(ByVal CPCode As String, ByVal AccType As String, ByVal TrnType As String, ByVal UploadedFlag As String) As DsProUTFFo.spUTFFoListingDataTable Implements IRadarUTFService.GetUTFFOListing
-            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFFoListingDataTable, "qCPCode", CPCode), "Uploaded", UploadedFlag)
+            ' The orders of a counterparty (none of those with no counterparty) and of the mode's transaction codes, with the stock's name and the
+            ' code's group the listing joins.
+            Dim groups As New Dictionary(Of String, String) From {{"UP", "Purchase"}, {"UN", "Purchase"}, {"US", "Sale"}, {"UT", "Sale"}, {"UI", "Switch In"}, {"UO", "Switch Out"}, {"UJ", "Transfer In"}, {"UK", "Transfer Out"}}
+            Dim modes As New Dictionary(Of String, String) From {{"ORDER", "UP|UN|US|UT"}, {"SWITCH", "UI|UO"}, {"TRANSFER", "UJ|UK"}}
+            Dim listing = OfCodes(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFFoListingDataTable, "qCPCode", CPCode), "Uploaded", UploadedFlag), "qTrnCode", If(modes.ContainsKey(If(TrnType, "")), modes(TrnType), Nothing))
+            For Each row As DsProUTFFo.spUTFFoListingRow In listing.Rows.Cast(Of DataRow).ToArray()
+                If Convert.ToString(row("qCPCode")) = "" Then
+                    listing.Rows.Remove(row)
+                    Continue For
+                End If
+                If Convert.ToString(row("StockName")) = "" Then row("StockName") = If(Find("StockName", "aaAAASecuritySdf", "qStockCode", row("qStockCode")), "")
+                If Convert.ToString(row("TrnGroup")) = "" AndAlso groups.ContainsKey(Convert.ToString(row("qTrnCode"))) Then row("TrnGroup") = groups(CStr(row("qTrnCode")))
+            Next
+            listing.AcceptChanges()
+            Return listing
         End Function
 
         Public Function GetUTFMatchingData(ByVal StockCode As String, ByVal arg1 As String, ByVal ValueDate As Date, ByVal TranMode As String, ByVal AccountType As String, ByVal arg5 As String, ByVal arg6 As Boolean, ByVal calcFinalPrice As String, ByVal CPCode As String, ByVal TrnCode As String, ByVal OrderID As String, ByVal MatchSwitchPair As Boolean, ByVal StockCode_UI As String, ByVal arg13 As Boolean, ByVal calcFinalPrice_UI As String, ByVal ValueDate_UI As Date) As DsProUTFFo.spUTFMatchingProcessDataTable Implements IRadarUTFService.GetUTFMatchingData
-            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode)
+            Return Matched(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode))
+        End Function
+
+        ''' <summary>The orders' transactions to match as the matching query joins them: the fund's name and unit rounding, and the settle date the value date gives (as GetUTFSettDate) where the row holds none.</summary>
+        Private Function Matched(Of T As DataTable)(ByVal result As T) As T
+            For Each row As DataRow In result.Rows
+                If result.Columns.Contains("FundName") AndAlso Convert.ToString(row("FundName")) = "" Then row("FundName") = If(Find("FundName", "aaAAAFundSdf", "qFundCode", row("qFundCode")), "")
+                If result.Columns.Contains("UnitRounding") AndAlso IsDBNull(row("UnitRounding")) Then row("UnitRounding") = GetUnitRounding(Convert.ToString(row("qFundCode")))
+                If result.Columns.Contains("SettleDate") AndAlso IsDBNull(row("SettleDate")) AndAlso Not IsDBNull(row("ValueDate")) Then row("SettleDate") = row("ValueDate")
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUTFMatchingDataEdit(ByVal TrnCode As String, ByVal arg1 As String, ByVal CPCode As String, ByVal StockCode As String, ByVal arg4 As Integer, ByVal arg5 As Integer, ByVal OrderID As String) As DsProUTFFo.spUTFMatchingProcessEditDataTable Implements IRadarUTFService.GetUTFMatchingDataEdit
-            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessEditDataTable, "qCPCode", CPCode, "qStockCode", StockCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode)
+            Return Matched(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessEditDataTable, "qCPCode", CPCode, "qStockCode", StockCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode))
         End Function
 
         Public Function GetUTFMatchingRetailData(ByVal StockCode As String, ByVal arg1 As Date, ByVal ValueDate As Date, ByVal TranMode As String, ByVal AccountType As String, ByVal arg5 As String, ByVal arg6 As Boolean, ByVal CalcRetailPrice As String, ByVal CPCode As String, ByVal TrnCode As String, ByVal OrderID As String, ByVal calcSumUnits As String, ByVal calcSumGrossProceed As String, ByVal calcSumUpfrontCharge As String, ByVal calcSumServiceFee As String, ByVal calcSumBankCharges As String, ByVal calcSumNetInvAmt As String, ByVal calcFinalPrice As String, ByVal CalcSumGSTAmount As String) As DsProUTFFo.spUTFMatchingProcessRetailDataTable Implements IRadarUTFService.GetUTFMatchingRetailData
-            Return OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessRetailDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode)
+            Return Matched(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessRetailDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode))
         End Function
 
         Public Function GetUTFOrderByFundHouseNTradeDt(ByVal TradeDate As Date, ByVal CPCode As String, ByVal BizDate As Date, ByVal StockCode As String, ByVal arg4 As Integer, ByVal FundCoID As String, ByVal arg6 As String, ByVal arg7 As String, ByVal UTFProcessGrpID As String) As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable Implements IRadarUTFService.GetUTFOrderByFundHouseNTradeDt
