@@ -50,6 +50,9 @@ Namespace Services
         End Sub
 
         Public Sub GenerateCorpEvt(ByVal arg0 As Boolean, ByVal ExDate As Date, ByVal EvtID As String, ByVal Cycle As Integer, ByRef MsgReturn As String, ByVal Curr As String) Implements ITransactionService.GenerateCorpEvt
+            ' Plain stand-in: booking each fund's entitlements of the events (from its holdings on
+            ' the ex-date) is the real server's own processing, which is not here; nothing is booked
+            ' and no reference number is answered (the screen shows the empty answer in its box).
             MsgReturn = ""
         End Sub
 
