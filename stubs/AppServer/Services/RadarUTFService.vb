@@ -267,13 +267,14 @@ Namespace Services
         End Function
 
         Public Function GetUTFFOListing(ByVal CPCode As String, ByVal AccType As String, ByVal TrnType As String, ByVal UploadedFlag As String) As DsProUTFFo.spUTFFoListingDataTable Implements IRadarUTFService.GetUTFFOListing
-            ' The orders of a counterparty (none of those with no counterparty) and of the mode's transaction codes, with the stock's name and the
-            ' code's group the listing joins.
+            ' The orders of a counterparty (none with no counterparty, as the query's LIKE leaves them
+            ' out) and of the mode's transaction codes, with the stock's name and the code's group the
+            ' listing joins.
             Dim groups As New Dictionary(Of String, String) From {{"UP", "Purchase"}, {"UN", "Purchase"}, {"US", "Sale"}, {"UT", "Sale"}, {"UI", "Switch In"}, {"UO", "Switch Out"}, {"UJ", "Transfer In"}, {"UK", "Transfer Out"}}
             Dim modes As New Dictionary(Of String, String) From {{"ORDER", "UP|UN|US|UT"}, {"SWITCH", "UI|UO"}, {"TRANSFER", "UJ|UK"}}
             Dim listing = OfCodes(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFFoListingDataTable, "qCPCode", CPCode), "Uploaded", UploadedFlag), "qTrnCode", If(modes.ContainsKey(If(TrnType, "")), modes(TrnType), Nothing))
             For Each row As DsProUTFFo.spUTFFoListingRow In listing.Rows.Cast(Of DataRow).ToArray()
-                If Convert.ToString(row("qCPCode")) = "" Then
+                If IsDBNull(row("qCPCode")) Then
                     listing.Rows.Remove(row)
                     Continue For
                 End If
