@@ -164,6 +164,11 @@ Public Class ScreensOfPiece3TransactionTests
                                              Assert.Equal(New String() {"T", "F"}, Column(grid, "DECSTATUS").ToArray())
                                              Dim generated As DataRow = StoreRows("BoEqtEvtDeclareTrn").Single(Function(r) Convert.ToString(r("qEvtDeclareID")) = "EVH19B01")
                                              Assert.Equal("MYR", Convert.ToString(generated("SettleCurr")))
+                                             ' Its dividend is booked for the fund holding the stock the day before: 20,000 units at 0.12 %.
+                                             Dim booked As DataRow = StoreRows("BoAAAPositionTrn").Single(Function(r) r.Table.Columns.Contains("qEvtDeclareID") AndAlso Convert.ToString(r("qEvtDeclareID")) = "EVH19B01")
+                                             Assert.Equal({"XR2F01", "1155", "DV", "20000", "24.00", "MYR"}, {"qFundCode", "qStockCode", "qTrnCode", "CummFV", "SCNetProceed", "SettCurrency"}.Select(Function(c) Convert.ToString(booked(c))).ToArray())
+                                             Assert.Contains(StoreRows("v_BoAAAPositionTrn"), Function(r) Convert.ToString(r("qEventTrxID")) = Convert.ToString(booked("qEventTrxID")))
+                                             Assert.Contains("EVH19B01: " & Convert.ToString(booked("qEventTrxID")), Messages)
 
                                              ' Delete answered Yes removes the one selected.
                                              view.SetRowCellValue(1, "Select", True)

@@ -50,10 +50,50 @@ Namespace Services
         End Sub
 
         Public Sub GenerateCorpEvt(ByVal arg0 As Boolean, ByVal ExDate As Date, ByVal EvtID As String, ByVal Cycle As Integer, ByRef MsgReturn As String, ByVal Curr As String) Implements ITransactionService.GenerateCorpEvt
-            ' Plain stand-in: booking each fund's entitlements of the events (from its holdings on
-            ' the ex-date) is the real server's own processing, which is not here; nothing is booked
-            ' and no reference number is answered (the screen shows the empty answer in its box).
-            MsgReturn = ""
+            ' Each declared event named (comma separated, its settlement currency in step in Curr) not
+            ' generated yet books one entitlement per holding of its stock: the holding as at the day
+            ' before the ex-date (holding basis 0) or on it, from the holdings' history. The dividend is
+            ' worked as the income adjustment works it: taxable holding x DivRate %, tax exempt holding
+            ' x TEDivRate %, tax and other charges the taxable and gross times their rates as entered;
+            ' a bonus or rights ratio gives holding x Ratio units. The answer is each event's
+            ' transaction numbers. All funds are of cycle 0 here, so cycle 0 books them all.
+            Dim lines As New List(Of String)
+            Dim currencies As String() = If(Curr, "").Split(","c)
+            Dim ids As String() = If(EvtID, "").Split(","c)
+            For i As Integer = 0 To ids.Length - 1
+                Dim decl As DataRow = Table("BoEqtEvtDeclareTrn").Select().FirstOrDefault(Function(r) Same(r("qEvtDeclareID"), ids(i).Trim()))
+                If decl Is Nothing Then Continue For
+                Dim rate = Function(c As String) CDec(If(decl.Table.Columns.Contains(c), Num(decl(c)), 0))
+                Dim field = Function(c As String) If(decl.Table.Columns.Contains(c), decl(c), DBNull.Value)
+                Dim stock As String = Text(decl("qStockCode"))
+                Dim evtExDate As Date = CDate(ToType(decl("ExecuteDate"), GetType(Date)))
+                Dim payDate As Object = If(IsDBNull(field("SettleDate")), evtExDate, field("SettleDate"))
+                Dim settleCurr As String = If(i < currencies.Length AndAlso currencies(i).Trim() <> "", currencies(i).Trim(), Text(field("SettleCurr")))
+                Dim holdDate As Date = If(rate("TBasis") = 0, Calendar.AddWorkDays(evtExDate, -1), evtExDate)
+                Dim booked As New List(Of String)
+                If Cycle = 0 AndAlso Not Table("BoAAAPositionTrn").Select().Any(Function(r) r.Table.Columns.Contains("qEvtDeclareID") AndAlso Same(r("qEvtDeclareID"), Text(decl("qEvtDeclareID")))) Then
+                    For Each held In Table("BoAAAPositionMstHst").Select().Where(Function(r) Same(r("qStockCode"), stock) AndAlso InRange(r, "HistoryDate", Date.MinValue, holdDate)).GroupBy(Function(r) Text(r("qMasterID")))
+                        Dim last As DataRow = held.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()
+                        Dim units As Decimal = CDec(Num(last("UnitFaceValue")))
+                        If units <= 0 Then Continue For
+                        Dim taxable As Decimal = Math.Round(units * rate("DivRate") / 100, 2)
+                        Dim exempt As Decimal = Math.Round(units * rate("TEDivRate") / 100, 2)
+                        Dim tax As Decimal = Math.Round(taxable * rate("TaxRate"), 2)
+                        Dim others As Decimal = Math.Round((taxable + exempt) * rate("OthDivFeeRate"), 2)
+                        Dim entitled As Decimal = If(rate("Ratio") > 0, Math.Floor(units * rate("Ratio")), units)
+                        Dim trxID As String = NextNo("CEV")
+                        Dim common As Object() = {"qEventTrxID", trxID, "qFundCode", last("qFundCode"), "qStockCode", stock, "qProductType", "EQT", "qTrnCode", decl("qTrnCode"), "TradeDate", evtExDate, "AccDate", evtExDate,
+                                                  "SettCurrency", settleCurr, "SCGrossProceed", taxable + exempt, "SCNetProceed", taxable + exempt - tax - others, "CummFV", units, "UnitFaceValue", entitled, "SettFlag", "0"}
+                        Insert("BoAAAPositionTrn", common.Concat({"qEvtDeclareID", decl("qEvtDeclareID"), "qMasterID", last("qMasterID"), "PayDate", payDate, "ExchgRateSF", 1, "TranIncome", taxable + exempt, "TranExpenses", tax + others, "Remarks", field("Remarks")}).ToArray())
+                        Insert("v_BoAAAPositionTrn", common.Concat({"StockName", Find("StockName", "aaAAASecuritySdf", "qStockCode", stock), "qTranMethod", "N"}).ToArray())
+                        Insert("spGetCorpEvtSplitData", "EventID", trxID, "SplitType", "_Ori", "qFundCode", last("qFundCode"), "qStockCode", stock, "StockName", Find("StockName", "aaAAASecuritySdf", "qStockCode", stock), "qTrnCode", decl("qTrnCode"), "TradeDate", evtExDate, "AccDate", evtExDate, "PayDate", payDate, "ExchgRateSF", 1,
+                               "UFV", units, "SCGrossProceed", taxable + exempt, "SCNetProceed", taxable + exempt - tax - others, "SCTaxDiv", taxable, "SCTEDiv", exempt, "SCTaxAmt", tax, "SCOthCharges", others, "SCIncPur", 0, "Remarks", field("Remarks"))
+                        booked.Add(trxID)
+                    Next
+                End If
+                lines.Add(Text(decl("qEvtDeclareID")) & ": " & If(booked.Count > 0, String.Join(", ", booked), "nothing to book"))
+            Next
+            MsgReturn = String.Join(Environment.NewLine, lines)
         End Sub
 
         Public Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal arg3 As Integer) As DataTable Implements ITransactionService.GetAccountViewListing
