@@ -31,13 +31,15 @@ Public Class PricingAndCashServiceScreensTests
     End Sub
 
     ' PROPERTY > Parcel SDF: a property's parcels are listed; New opens the parcel form, which keeps
-    ' a parcel with blank fields unsaved, saves a filled one and the list shows it.
+    ' a parcel with blank fields unsaved, saves a filled one and the list shows it; Edit opens a
+    ' sample parcel with its stored values and saves the change (put back after).
     <Fact>
     Public Sub PropertyParcelIsAddedAndListed()
         SignIn()
         Dim code As String = "PC" & DateTime.Now.ToString("HHmmssfff")
         Dim uc As New UcRProParcelSDF
         Dim stillOpenWhenBlank As Boolean = False
+        Dim areaShown As String = Nothing
         OpenTab(uc, "Parcel SDF", Sub()
                                       uc.CmbStockCode.SetMyValue("PR001")
                                       PressTool(uc, "ToolStrip1", "BtnRefresh")
@@ -68,9 +70,21 @@ Public Class PricingAndCashServiceScreensTests
                                       PressTool(uc, "ToolStrip1", "BtnNew")
                                       Assert.Contains(code, ListedIn(uc.GridParcel, "qParcelCode"))
                                       Assert.Contains("PARCEL01", ListedIn(uc.GridParcel, "qParcelCode"))
+                                      uc.GridView.FocusedRowHandle = ListedIn(uc.GridParcel, "qParcelCode").IndexOf("PARCEL03")
+                                      WhenShown(Of FormRProParcel)(Sub(f)
+                                                                       areaShown = f.TxtLettableArea.Text
+                                                                       f.TxtLettableArea.Text = "1650"
+                                                                       f.BtnSave.PerformClick()
+                                                                   End Sub)
+                                      PressTool(uc, "ToolStrip1", "BtnEdit")
                                   End Sub)
+        Dim edited As DataRow = AppServer.Store.Table("aaProParcelPdf").Select("qParcelCode = 'PARCEL03'").Single()
+        Dim editedArea As String = Convert.ToString(edited("LettableArea"))
+        edited("LettableArea") = areaShown
+        Assert.Equal("1500", areaShown)
+        Assert.Equal("1650", editedArea)
         Assert.True(stillOpenWhenBlank)
-        Assert.Equal(MainMdl.MYLanguage.Str_SuccessfullySaved, Assert.Single(Messages))
+        Assert.Equal({MainMdl.MYLanguage.Str_SuccessfullySaved, MainMdl.MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
         Dim stored As DataRow = AppServer.Store.Table("aaProParcelPdf").Rows.Cast(Of DataRow).Single(Function(r) Convert.ToString(r("qParcelCode")) = code)
         Assert.Equal("PR001", Convert.ToString(stored("qStockCode")))
         Assert.Equal("4200", Convert.ToString(stored("GrossRent")))

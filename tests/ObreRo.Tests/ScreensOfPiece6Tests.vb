@@ -492,7 +492,8 @@ Public Class ScreensOfPiece6Tests
     End Sub
 
     ' Property > Buy | Sell: a purchase with nothing keyed is not saved; a new property bought is
-    ' stored as a property and as a security of the PRO product type, and the screen is cleared.
+    ' stored as a property and as a security of the PRO product type, and the screen is cleared; the
+    ' fund now holds it (a PB transaction), so a sale lists it; sold (PS), it is listed no more.
     <Fact>
     Public Sub PropertyPurchaseIsStoredAsANewProperty()
         SignIn()
@@ -523,14 +524,53 @@ Public Class ScreensOfPiece6Tests
                                       uc.CmbCP.SetMyValue("CP001")
                                       uc.BtnSave.PerformClick()
                                       Assert.Equal("", uc.TxtStockCode.Text)
+                                      ' A sale: the property fields are keyed in buying mode (the screen asks for them), then sold.
+                                      uc.CmbTranMode.SelectedIndex = 1
+                                      uc.CmbFundCode.SetMyValue("FUND01")
+                                      GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                      PickFromList(uc, "CmbStockCode", code)
+                                      Assert.Contains(code, CType(uc.CmbStockCode.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qStockCode"))))
+                                      uc.CmbTranMode.SelectedIndex = 0
+                                      uc.TxtStockCode.Text = code
+                                      uc.TxtPropertyName.Text = "Menara Test"
+                                      uc.TxtDesc.Text = "Office tower"
+                                      uc.CmbCountry.SetMyValue("MY")
+                                      uc.CmbFunCurrency.SetMyValue("MYR")
+                                      uc.CmbPropertyType.SetMyValue("COMM")
+                                      uc.TxtAddress.Text = "1 Jalan Test, Kuala Lumpur"
+                                      uc.TxtLocationCode.Text = "KL01"
+                                      uc.TxtLocationRating.Text = "A"
+                                      uc.CmbTranMode.SelectedIndex = 1
+                                      uc.CmbStockCode.EditValue = code
+                                      uc.TxtCostSC.Text = "1400000"
+                                      uc.TxtExchangeRate.Text = "1"
+                                      uc.TxtCommission.Text = "14000"
+                                      uc.TxtStampDuty.Text = "0"
+                                      uc.TxtTaxes.Text = "0"
+                                      uc.TxtOtherExpenses.Text = "1000"
+                                      uc.TxtRealisedGain.Text = "150000"
+                                      uc.TxtFXGain.Text = "0"
+                                      uc.TxtRemark.Text = "Sold"
+                                      uc.CmbCP.SetMyValue("CP001")
+                                      uc.BtnSave.PerformClick()
+                                      uc.CmbTranMode.SelectedIndex = 1
+                                      uc.CmbFundCode.SetMyValue("FUND01")
+                                      PickFromList(uc, "CmbStockCode", "PR001")
+                                      Assert.DoesNotContain(code, CType(uc.CmbStockCode.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qStockCode"))))
                                   End Sub)
+        Dim deals As DataRow() = AppServer.Store.Table("BoAAAPositionTrn").Select("qStockCode = '" & code & "'", "qTrnCode")
+        Assert.Equal({"PB", "PS"}, deals.Select(Function(r) CStr(r("qTrnCode"))).ToArray())
+        Assert.Equal(1276500D, CDec(deals(0)("SCNetProceed")))
+        Assert.Equal(1385000D, CDec(deals(1)("SCNetProceed")))
+        Assert.All(deals, Sub(r) Assert.Equal("FUND01", CStr(r("qFundCode"))))
+        Assert.Equal(0D, CDec(AppServer.Store.Table("BoAAAPositionMstHst").Select("qStockCode = '" & code & "'").Single()("UnitFaceValue")))
         Assert.Equal("1,250,000.00", costShown)
-        Dim pro As DataRow = Assert.Single(AppServer.Store.Table("aaProSecurityPdf").Select("qStockCode = '" & code & "'"))
+        Dim pro As DataRow = AppServer.Store.Table("aaProSecurityPdf").Select("qStockCode = '" & code & "'").First()
         Assert.Equal("1 Jalan Test, Kuala Lumpur", CStr(pro("Address")))
-        Dim security As DataRow = Assert.Single(AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & code & "'"))
+        Dim security As DataRow = AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & code & "'").First()
         Assert.Equal("Menara Test", CStr(security("StockName")))
         Assert.Equal("PRO", CStr(security("qProductType")))
-        Assert.Equal(MainMdl.MYLanguage.Str_SuccessfullySaved, Assert.Single(Messages))
+        Assert.Equal({MainMdl.MYLanguage.Str_SuccessfullySaved, MainMdl.MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
     End Sub
     ' Property > Rent: a rent with nothing keyed is not saved; the parcel picked brings its lettable
     ' area, the rent per square foot typed gives the gross rent, and the rent is saved on the parcel,
