@@ -29,11 +29,19 @@ Public Class StoppedJobsDTests
         Dim uc As New UcRUPProcUnitPricing
         Dim shownDate As Date
         Dim funds As List(Of String) = Nothing, names As List(Of String) = Nothing
-        OpenTab(uc, "Process Unit Pricing", Sub()
-                                                shownDate = uc.DateEditPricingDate.DateTime
-                                                funds = ListedIn(uc.GridMain, "qFundCode")
-                                                names = ListedIn(uc.GridMain, "FundName")
-                                            End Sub)
+        ' The sample open pricing of FUND05 is put on the business date (the clock's date) for this run.
+        Dim pricing As DataRow = AppServer.Store.Table("BoAAAUPricingTrn").Select("qFundCode = 'FUND05'")(0)
+        Dim sampleDate As Object = pricing("qValDate")
+        pricing("qValDate") = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Try
+            OpenTab(uc, "Process Unit Pricing", Sub()
+                                                    shownDate = uc.DateEditPricingDate.DateTime
+                                                    funds = ListedIn(uc.GridMain, "qFundCode")
+                                                    names = ListedIn(uc.GridMain, "FundName")
+                                                End Sub)
+        Finally
+            pricing("qValDate") = sampleDate
+        End Try
         Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), shownDate)
         Assert.Contains("FUND05", funds)
         Assert.Equal("Closed Dividend Fund", names(funds.IndexOf("FUND05")))

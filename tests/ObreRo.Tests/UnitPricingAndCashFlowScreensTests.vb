@@ -54,22 +54,30 @@ Public Class UnitPricingAndCashFlowScreensTests
         Dim UC As New ObreRo.UcRUPUnitInputLimit
         Dim stayedOpen As Boolean = False
         Dim listedOnOpening As List(Of String) = Nothing
-        OpenTab(UC, "U.P. Input Limit ", Sub()
-                                             ' Opened on the business date, Search lists that day's limits.
-                                             Press(UC, "BtnSearch")
-                                             listedOnOpening = ListedIn(UC.GridUPInput, "qFundCode")
-                                             UC.dtValueDate.DateTime = New Date(2026, 11, 20)
-                                             WhenShown(Of ObreRo.FormUnitPricingUnitInputRec)(Sub(f)
-                                                                                                  Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsCreated").EditValue = 1000
-                                                                                                  Press(f, "BtnOk")
-                                                                                                  stayedOpen = f.Visible
-                                                                                                  Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFund").SetMyValue("FUND02")
-                                                                                                  Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditDollarCreated").EditValue = 1250
-                                                                                                  Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsRedeem").EditValue = 400
-                                                                                                  Press(f, "BtnOk")
-                                                                                              End Sub)
-                                             Press(UC, "BtnInput")
-                                         End Sub)
+        ' The sample limit of FUND05 is put on the business date (the clock's date) for this run.
+        Dim limit As DataRow = AppServer.Store.Table("BoAAAUPricingInputTrnLimit").Select("qFundCode = 'FUND05'")(0)
+        Dim sampleDate As Object = limit("qValDate")
+        limit("qValDate") = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Try
+            OpenTab(UC, "U.P. Input Limit ", Sub()
+                                                 ' Opened on the business date, Search lists that day's limits.
+                                                 Press(UC, "BtnSearch")
+                                                 listedOnOpening = ListedIn(UC.GridUPInput, "qFundCode")
+                                                 UC.dtValueDate.DateTime = New Date(2026, 11, 20)
+                                                 WhenShown(Of ObreRo.FormUnitPricingUnitInputRec)(Sub(f)
+                                                                                                      Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsCreated").EditValue = 1000
+                                                                                                      Press(f, "BtnOk")
+                                                                                                      stayedOpen = f.Visible
+                                                                                                      Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFund").SetMyValue("FUND02")
+                                                                                                      Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditDollarCreated").EditValue = 1250
+                                                                                                      Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsRedeem").EditValue = 400
+                                                                                                      Press(f, "BtnOk")
+                                                                                                  End Sub)
+                                                 Press(UC, "BtnInput")
+                                             End Sub)
+        Finally
+            limit("qValDate") = sampleDate
+        End Try
         Assert.True(stayedOpen)
         Assert.Equal(New String() {"FUND05"}, listedOnOpening.ToArray())
         Dim saved As DataRow = StoreRow("BoAAAUPricingInputTrnLimit", "qFundCode = 'FUND02'")
