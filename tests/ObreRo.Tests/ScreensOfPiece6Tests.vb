@@ -71,11 +71,13 @@ Public Class ScreensOfPiece6Tests
     End Sub
 
     ' Derivative > Currency Forward > Currency Hedge: a fund's hedge positions are listed with the
-    ' order amount opposite to the hedge needed, rounded down as chosen; Select ticks them all.
+    ' order amount opposite to the hedge needed, rounded down as chosen; Select ticks them all; all
+    ' funds list every fund's positions.
     <Fact>
     Public Sub CurrencyHedgeListsRoundedOrdersAndTicksAll()
         SignIn()
         Dim uc As New UcRDFWDCurHedge
+        Dim allFunds As DataTable = Nothing
         OpenTab(uc, "Currency Hedge", Sub()
                                           uc.cmbRoundOption.SelectedIndex = 1
                                           uc.cmbFundCode.PerformClick(uc.cmbFundCode.Properties.Buttons(0))
@@ -90,7 +92,13 @@ Public Class ScreensOfPiece6Tests
                                           Assert.Equal(GetType(Boolean), CType(uc.gcCurHedge.DataSource, DataTable).Columns("Select").DataType)
                                           uc.chkAll.Checked = True
                                           Assert.All(rows, Sub(r) Assert.True(CBool(r("Select"))))
+                                          uc.cmbFundCode.EditValue = "%%"
+                                          uc.btnRefresh.PerformClick()
+                                          allFunds = CType(uc.gcCurHedge.DataSource, DataTable)
                                       End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"FUND01", "FUND02", "FUND03", "FUND04"}, allFunds.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qFundCode"))).Distinct().OrderBy(Function(c) c).ToArray())
+        Assert.Equal(-40000D, CDec(allFunds.Select("qFundCode = 'FUND01'")(0)("OrderAmt")))
     End Sub
     ' Portfolio > Benchmark Rate: a search with no benchmark code is stopped by the screen's check; a
     ' range with no rates gives a new row for its first day, which is saved with the rate typed in
