@@ -121,11 +121,11 @@ Namespace Services
         End Function
 
         Public Function GetLNKFoTrnByOrderID(ByVal OrderID As String) As DsProDevFo.FoLnkPositionTrnDataTable Implements IRadarDerivativeService.GetLNKFoTrnByOrderID
-            Return Filtered(New DsProDevFo.FoLnkPositionTrnDataTable)
+            Return Filtered(New DsProDevFo.FoLnkPositionTrnDataTable, "qLnkOrderID", OrderID)
         End Function
 
         Public Function GetLNKFoTrnByTrnID(ByVal TrnID As String) As DsProDevFo.FoLnkPositionTrnDataTable Implements IRadarDerivativeService.GetLNKFoTrnByTrnID
-            Return Filtered(New DsProDevFo.FoLnkPositionTrnDataTable)
+            Return Filtered(New DsProDevFo.FoLnkPositionTrnDataTable, "qLnkTrnID", TrnID)
         End Function
 
         Public Function GetLNKHoldingForMaturity(ByVal arg0 As String, ByVal FundCode As String, ByVal Cycle As String, ByVal arg3 As String, ByVal DerType As String) As DsProGenBo.pvBoAAAPositionMstHstGetDCIHoldingForMaturityDataTable Implements IRadarDerivativeService.GetLNKHoldingForMaturity

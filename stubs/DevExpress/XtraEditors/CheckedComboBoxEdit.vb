@@ -13,7 +13,7 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New()
             AddHandler Properties.Items.ItemCheckChanged, AddressOf Items_ItemCheckChanged
-            AddHandler Properties.Items.Changed, Sub(s, e) UpdateDisplay()
+            AddHandler Properties.Items.Changed, AddressOf Items_Changed
             If InnerTextBox IsNot Nothing Then InnerTextBox.ReadOnly = True
         End Sub
 
@@ -63,6 +63,16 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnInnerTextChanged()
+        End Sub
+
+        ' The value held checks its items; an item added checked adds its value to the value held.
+        Private Sub Items_Changed(sender As Object, e As EventArgs)
+            Dim vals As List(Of String) = CheckedValues()
+            Dim added As String() = (From i In Properties.Items Where i.CheckState = CheckState.Checked AndAlso Not vals.Contains(If(i.Value, "").ToString()) Select v = If(i.Value, "").ToString()).ToArray()
+            If added.Length > 0 Then
+                EditValue = String.Join(Properties.SeparatorChar & " ", vals.Concat(added).ToArray())
+            End If
+            UpdateDisplay()
         End Sub
 
         Private Sub Items_ItemCheckChanged(sender As Object, e As EventArgs)
