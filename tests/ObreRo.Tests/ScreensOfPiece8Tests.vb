@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
 Imports ObreRo
@@ -21,6 +21,17 @@ Public Class ScreensOfPiece8Tests
                                           Find(Of TextEdit)(ucTemp, "TxtSearch").Text = "AGT02"
                                           Press(ucTemp, "BtnSearch")
                                           Assert.Equal(New String() {"AGT02"}, Column(grid, "qAgentCode").ToArray())
+                                          ' Edit opens the agent's form on the listed agent; a changed name saves and is listed again.
+                                          Dim name As String = "Agent " & Guid.NewGuid().ToString("N").Substring(0, 6)
+                                          OnDialog(Of FormAgent)(Sub(dialog)
+                                                                     Fill(dialog, "TxtAgentName", name)
+                                                                     Press(dialog, "BtnSave")
+                                                                 End Sub)
+                                          Click(ucTemp, "BtnEdit")
+                                          Assert.Contains(Messages, Function(m) m.StartsWith("Data Successfully Saved!"))
+                                          Assert.Equal(name, Convert.ToString(StoreRows("_AgentSdf").Single(Function(r) Convert.ToString(r("qAgentCode")) = "AGT02")("AgentName")))
+                                          Press(ucTemp, "BtnSearch")
+                                          Assert.Contains(name, Column(grid, "AgentName"))
                                       End Sub)
     End Sub
 

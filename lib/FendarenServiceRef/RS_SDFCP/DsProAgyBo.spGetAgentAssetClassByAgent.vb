@@ -1,4 +1,4 @@
-' Stand-in for the spGetAgentAssetClassByAgent table of the typed dataset DsProAgyBo (RS_SDFCP service reference).
+﻿' Stand-in for the spGetAgentAssetClassByAgent table of the typed dataset DsProAgyBo (RS_SDFCP service reference).
 Namespace RS_SDFCP
     Partial Public Class DsProAgyBo
 
@@ -6,7 +6,7 @@ Namespace RS_SDFCP
             Inherits FendarenDataTable(Of spGetAgentAssetClassByAgentRow)
 
             Public Sub New()
-                MyBase.New("spGetAgentAssetClassByAgent", "VetoFlag", GetType(Int32), "Eligible", GetType(String))
+                MyBase.New("spGetAgentAssetClassByAgent", "qCommAssetClass", GetType(String), "CommAssetClassDesc", GetType(String), "VetoFlag", GetType(Int32), "EffectiveDate", GetType(DateTime), "BaseRate", GetType(Double))
             End Sub
 
             Public Function NewspGetAgentAssetClassByAgentRow() As spGetAgentAssetClassByAgentRow

@@ -1,4 +1,4 @@
-' Stand-in for the application server's SDFCPService: answers from the in-memory store.
+﻿' Stand-in for the application server's SDFCPService: answers from the in-memory store.
 Imports FendarenServiceRef.RS_SDFCP
 
 Namespace Services
@@ -111,7 +111,18 @@ Namespace Services
         End Function
 
         Public Function GetAgentAssetClassByAgentView(ByVal Code As String) As DsProAgyBo.spGetAgentAssetClassByAgentDataTable Implements ISDFCPService.GetAgentAssetClassByAgentView
-            Return FilteredFrom("_AgentAssetClassSdf", New DsProAgyBo.spGetAgentAssetClassByAgentDataTable)
+            ' One row per commission asset class: ticked (VetoFlag 1) where the agent holds it, with the agent's latest
+            ' "ALL" base rate of the class (none yet: the agent's start date and a zero rate).
+            Dim result As New DsProAgyBo.spGetAgentAssetClassByAgentDataTable
+            Dim start As Object = ToType(Desc("StartDate", "_AgentSdf", "qAgentCode", Code), GetType(Date))
+            For Each assetClass As DataRow In Table("_AgentCommAssetClassSdf").Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted)
+                Dim cls As String = Text(assetClass("qCommAssetClass"))
+                Dim rate As DataRow = Table("_AgentBaseRateChartSdf").Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qAgentCode"), Code) AndAlso Same(r("qCommAssetClass"), cls) AndAlso Same(r("AccountCAT"), "ALL")).OrderByDescending(Function(r) CDate(ToType(r("EffectiveDate"), GetType(Date)))).FirstOrDefault()
+                Dim held As Boolean = Table("_AgentAssetClassSdf").Rows.Cast(Of DataRow).Any(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qAgentCode"), Code) AndAlso Same(r("qComAssetClass"), cls))
+                result.Rows.Add(cls, Text(assetClass("CommAssetClassDesc")), If(held, 1, 0),
+                                If(rate Is Nothing, If(IsDBNull(start) OrElse start Is Nothing, Date.Today, start), ToType(rate("EffectiveDate"), GetType(Date))), If(rate Is Nothing, 0, ToType(rate("BaseRate"), GetType(Double))))
+            Next
+            Return result
         End Function
 
         Public Function GetAgentAssetClassDate(ByVal Code As String, ByVal StartDate As Date, ByVal CommAsset As String, ByVal arg3 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentAssetClassDate
