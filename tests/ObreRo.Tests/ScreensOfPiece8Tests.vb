@@ -81,36 +81,52 @@ Public Class ScreensOfPiece8Tests
     End Sub
 
     <Fact>
-    Public Sub CommissionChartListsChartsOfEachCategory()
+    Public Sub CommissionChartListsChartsOfEachCategoryAndDeletesOne()
         SignIn()
+        Dim category As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper()
+        AppServer.Store.Insert("_AgentCommChartSdf", "qAgentComCategory", category, "EffectiveDate", "2026-01-02T00:00:00", "Rank", "1", "qCommAssetClass", "EQT", "OvrRate", 1, "CalcBasis", "G", "KeyInBy", "admin", "KeyInDate", "2026-01-02T09:00:00")
         Dim ucTemp As New UcRAGCommChartSdf
         Tab(ucTemp, "Commission Chart", Sub()
                                             Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
                                             Assert.Equal(New String() {"AGENTC01", "AGENTC02"}, Column(grid, "qAgentComCategory").Where(Function(c) c.StartsWith("AGENTC")).OrderBy(Function(c) c).ToArray())
                                             Assert.Contains("BND", Column(grid, "qCommAssetClass"))
+                                            DeleteListed(ucTemp, grid, "qAgentComCategory", category)
+                                            Assert.DoesNotContain(StoreRows("_AgentCommChartSdf"), Function(r) Convert.ToString(r("qAgentComCategory")) = category)
+                                            Assert.DoesNotContain(category, Column(grid, "qAgentComCategory"))
                                         End Sub)
     End Sub
 
     <Fact>
-    Public Sub TrailerCommissionListsRatesByCategory()
+    Public Sub TrailerCommissionListsRatesByCategoryAndDeletesOne()
         SignIn()
+        Dim category As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper()
+        AppServer.Store.Insert("_AgentTrailerCommSdf", "qAgentComCategory", category, "EffectiveDate", "2026-01-02T00:00:00", "Rank", "1", "qCurrencyCode", "MYR", "BaseFlag", 0, "OvrTrailerRate", 1, "qTrailerComType", "TRAILE01", "TrailerRate", 0.5, "ThChargeCode", "THCHAR01", "KeyInBy", "admin", "KeyInDate", "2026-01-02T09:00:00")
         Dim ucTemp As New UcRAGTrailerCommSDF
         Tab(ucTemp, "Trailer Commission", Sub()
                                               Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
                                               Assert.Contains("AGENTC01", Column(grid, "qAgentComCategory"))
                                               Assert.Contains("USD", Column(grid, "qCurrencyCode"))
+                                              DeleteListed(ucTemp, grid, "qAgentComCategory", category)
+                                              Assert.DoesNotContain(StoreRows("_AgentTrailerCommSdf"), Function(r) Convert.ToString(r("qAgentComCategory")) = category)
+                                              Assert.DoesNotContain(category, Column(grid, "qAgentComCategory"))
                                           End Sub)
     End Sub
 
     <Fact>
-    Public Sub AgentPairListsMasterAgentHistoryOfAllAgents()
+    Public Sub AgentPairListsMasterAgentHistoryOfAllAgentsAndDeletesOne()
         SignIn()
+        Dim subAgent As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper()
+        AppServer.Store.Insert("_AgentMasterHst", "qAgentCode", "AGT01", "qSubAgentCode", subAgent, "HistoryDate", "2026-01-02T00:00:00", "qCommAssetClass", "EQT", "FundCommCat", "STD", "qAgentComCategory", "AGENTC01",
+                               "AgencySharingRate", 1, "OverrideRate", 1, "qLstLinkAgentCode", "AGT01", "AgentRank", 1, "SubAgentRank", 1, "LstLinkAgentRank", 1, "KeyInBy", "admin", "KeyInDate", "2026-01-02T09:00:00")
         Dim ucTemp As New UcRAGMasterAgentHst
         Tab(ucTemp, "Agent Pair", Sub()
                                       Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
                                       Press(ucTemp, "btnList")
                                       Assert.Contains("AGT01", Column(grid, "qAgentCode"))
                                       Assert.Contains("AGT02", Column(grid, "qAgentCode"))
+                                      DeleteListed(ucTemp, grid, "qSubAgentCode", subAgent)
+                                      Assert.DoesNotContain(StoreRows("_AgentMasterHst"), Function(r) Convert.ToString(r("qSubAgentCode")) = subAgent)
+                                      Assert.DoesNotContain(subAgent, Column(grid, "qSubAgentCode"))
                                   End Sub)
     End Sub
 
@@ -811,6 +827,15 @@ Public Class ScreensOfPiece8Tests
         Next
         Return Nothing
     End Function
+
+    ''' <summary>Focuses the listed row whose column holds the value and presses Delete, confirming it.</summary>
+    Private Shared Sub DeleteListed(ByVal root As Control, ByVal grid As GridControl, ByVal column As String, ByVal value As String)
+        Dim view As Views.Grid.GridView = CType(grid.MainView, Views.Grid.GridView)
+        view.FocusedRowHandle = Enumerable.Range(0, view.DataRowCount).First(Function(h) Convert.ToString(view.GetDataRow(h)(column)) = value)
+        Answers.Enqueue(DialogResult.Yes)
+        Click(root, "BtnDelete")
+        Assert.Contains("Done!", Messages)
+    End Sub
 
     ''' <summary>Types text into editors: name, text, name, text ...</summary>
     Private Shared Sub Fill(ByVal root As Control, ByVal ParamArray nameText() As String)
