@@ -1,4 +1,4 @@
-Imports DevExpress.XtraEditors
+﻿Imports DevExpress.XtraEditors
 Imports FendarenServiceRef
 
 ' The screens opened by the ribbon handlers of FormOnePortFolioMain.9.vb, each created as its handler
@@ -311,6 +311,8 @@ Public Class ScreensOfPiece9Tests
         Dim refusedMessages As String() = Nothing
         Dim listed As DataTable = Nothing
         Dim relisted As DataTable = Nothing
+        Dim afterDelete As DataTable = Nothing
+        Dim trnId As String = "CMD" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         OpenTab(UCComEntry, "Commission Entry Screen",
                 Sub()
                     Find(Of FendarenControls.FendarenLookUpEdit)(UCComEntry, "CmbSource").EditValue = "ADHOC9"
@@ -324,9 +326,17 @@ Public Class ScreensOfPiece9Tests
                     Press(UCComEntry, "SearchBtn")
                     listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
                     listed.Select("TrnID = 'CM902'")(0)("CommAmt") = 95.5
+                    AppServer.Store.Insert("_AgentMiscCommTrn", "TrnID", trnId, "Source", "ADHOC9", "Contract", trnId, "TrnDate", "2031-03-20T00:00:00", "qAgentCode", "AGT01", "Description", "To delete",
+                                           "CommAmt", 1, "MCommAmt", 1, "Currency", "MYR", "Status", 0, "KeyInDate", "2031-03-20T09:00:00", "KeyInBy", "admin")
                     Answers.Enqueue(DialogResult.Yes)
                     Press(UCComEntry, "BtnSave")
                     relisted = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
+                    ' The row's delete button, confirmed, removes that transaction.
+                    Dim view = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                    view.FocusedRowHandle = Enumerable.Range(0, view.DataRowCount).First(Function(h) CStr(view.GetDataRow(h)("TrnID")) = trnId)
+                    Answers.Enqueue(DialogResult.Yes)
+                    UCComEntry.GetType().GetMethod("DeleteButton_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(UCComEntry, {Nothing, Nothing})
+                    afterDelete = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
                 End Sub)
         Assert.Equal({"Start date cannot be later than the end date."}, refusedMessages)
         Assert.Equal({"CM901", "CM902"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
@@ -335,7 +345,10 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal(150D, CDec(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = 'CM901'")(0)("CommAmt")))
         ' After saving, the screen lists the transactions again from the server, the new amount among them.
         Assert.Equal(95.5D, CDec(relisted.Select("TrnID = 'CM902'")(0)("CommAmt")))
-        Assert.Equal(2, relisted.Rows.Count)
+        Assert.Equal({"CM901", "CM902", trnId}, relisted.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
+        Assert.Contains("Selected row have been deleted.", Messages)
+        Assert.Empty(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = '" & trnId & "'"))
+        Assert.Equal({"CM901", "CM902"}, afterDelete.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
     End Sub
 
     <Fact>

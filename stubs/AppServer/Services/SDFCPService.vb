@@ -63,6 +63,11 @@ Namespace Services
         End Sub
 
         Public Sub DeleteAgentMiscCommTrn(ByVal deleteRowDataTable As DsProAgyBo._AgentMiscCommTrnDataTable) Implements ISDFCPService.DeleteAgentMiscCommTrn
+            ' The rows sent are the ones the user flagged for deletion: each is removed by its TrnID.
+            deleteRowDataTable.PrimaryKey = {deleteRowDataTable.Columns("TrnID")}
+            For Each row As DataRow In deleteRowDataTable.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).ToArray()
+                row.Delete()
+            Next
             Save(deleteRowDataTable)
         End Sub
 
@@ -436,6 +441,13 @@ Namespace Services
         Public Sub UpdateAgentMiscCommTrn(ByVal changes As DataTable) Implements ISDFCPService.UpdateAgentMiscCommTrn
             ' A transaction is known by its TrnID (the screen sends its own columns, such as Delete, too).
             If changes IsNot Nothing AndAlso changes.Columns.Contains("TrnID") Then changes.PrimaryKey = {changes.Columns("TrnID")}
+            ' Only the transaction's own columns are stored (the screen's Delete flag would come back on every listing).
+            Dim own As New DsProAgyBo._AgentMiscCommTrnDataTable
+            If changes IsNot Nothing Then
+                For Each column As DataColumn In changes.Columns.Cast(Of DataColumn).Where(Function(c) Not own.Columns.Contains(c.ColumnName)).ToArray()
+                    changes.Columns.Remove(column)
+                Next
+            End If
             Save(changes)
         End Sub
 
