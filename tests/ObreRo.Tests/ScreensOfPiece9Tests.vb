@@ -337,6 +337,18 @@ Public Class ScreensOfPiece9Tests
                     Answers.Enqueue(DialogResult.Yes)
                     UCComEntry.GetType().GetMethod("DeleteButton_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(UCComEntry, {Nothing, Nothing})
                     afterDelete = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
+                    ' Add Record saves a new transaction, numbered by the server.
+                    WhenShown(Of ObreRo.FormRAGCommissionNewEntry)(Sub(entry)
+                                                                        Find(Of FendarenControls.FendarenLookUpEdit)(entry, "SourceCombox").EditValue = "ADHOC9"
+                                                                        Find(Of TextEdit)(entry, "ContractEdit").Text = trnId
+                                                                        Find(Of DateEdit)(entry, "TrnDateEdit").EditValue = New Date(2031, 3, 20)
+                                                                        Find(Of FendarenControls.FendarenLookUpEdit)(entry, "qAgentCodeCombox").EditValue = "AGT01"
+                                                                        Find(Of TextEdit)(entry, "CommAmtEdit").Text = "12.5"
+                                                                        Find(Of TextEdit)(entry, "MCommAmtEdit").Text = "12.5"
+                                                                        Find(Of FendarenControls.FendarenLookUpEdit)(entry, "CurrencyCombox").EditValue = "MYR"
+                                                                        Press(entry, "BtnSave")
+                                                                    End Sub)
+                    Find(Of ToolStrip)(UCComEntry, "ToolStrip").Items("AddRecordBtn").PerformClick()
                 End Sub)
         Assert.Equal({"Start date cannot be later than the end date."}, refusedMessages)
         Assert.Equal({"CM901", "CM902"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
@@ -348,6 +360,10 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal({"CM901", "CM902", trnId}, relisted.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
         Assert.Contains("Selected row have been deleted.", Messages)
         Assert.Empty(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = '" & trnId & "'"))
+        Assert.Contains("New record added successfully.", Messages)
+        Dim added As DataRow = AppServer.Store.Table("_AgentMiscCommTrn").Select("Contract = '" & trnId & "'").Single()
+        Assert.StartsWith("CM", CStr(added("TrnID")))
+        Assert.Equal(1, AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = '" & CStr(added("TrnID")) & "'").Length)
         Assert.Equal({"CM901", "CM902"}, afterDelete.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
     End Sub
 

@@ -7,6 +7,19 @@ Namespace Services
         Implements ISDFCPService
 
         Public Sub AddAgentMiscCommTrn(ByVal Table As DsProAgyBo._AgentMiscCommTrnDataTable) Implements ISDFCPService.AddAgentMiscCommTrn
+            ' A new transaction comes without its TrnID: the server numbers it on from the highest CM number stored.
+            Dim last As Integer = 0
+            For Each stored As DataRow In Store.Table("_AgentMiscCommTrn").Rows
+                Dim number As Integer
+                Dim id As String = Text(stored("TrnID"))
+                If id.StartsWith("CM") AndAlso Integer.TryParse(id.Substring(2), number) Then last = Math.Max(last, number)
+            Next
+            For Each row As DsProAgyBo._AgentMiscCommTrnRow In Table.Rows
+                If row.RowState = DataRowState.Added AndAlso String.IsNullOrWhiteSpace(row.TrnID) Then
+                    last += 1
+                    row.TrnID = "CM" & last
+                End If
+            Next
             Save(Table)
         End Sub
 
