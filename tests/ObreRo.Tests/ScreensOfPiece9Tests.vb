@@ -1,4 +1,4 @@
-Imports DevExpress.XtraEditors
+﻿Imports DevExpress.XtraEditors
 Imports FendarenServiceRef
 
 ' The screens opened by the ribbon handlers of FormOnePortFolioMain.9.vb, each created as its handler
@@ -311,6 +311,8 @@ Public Class ScreensOfPiece9Tests
         Dim refusedMessages As String() = Nothing
         Dim listed As DataTable = Nothing
         Dim relisted As DataTable = Nothing
+        Dim afterDelete As DataTable = Nothing
+        Dim trnId As String = "CMD" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         OpenTab(UCComEntry, "Commission Entry Screen",
                 Sub()
                     Find(Of FendarenControls.FendarenLookUpEdit)(UCComEntry, "CmbSource").EditValue = "ADHOC9"
@@ -324,9 +326,29 @@ Public Class ScreensOfPiece9Tests
                     Press(UCComEntry, "SearchBtn")
                     listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
                     listed.Select("TrnID = 'CM902'")(0)("CommAmt") = 95.5
+                    AppServer.Store.Insert("_AgentMiscCommTrn", "TrnID", trnId, "Source", "ADHOC9", "Contract", trnId, "TrnDate", "2031-03-20T00:00:00", "qAgentCode", "AGT01", "Description", "To delete",
+                                           "CommAmt", 1, "MCommAmt", 1, "Currency", "MYR", "Status", 0, "KeyInDate", "2031-03-20T09:00:00", "KeyInBy", "admin")
                     Answers.Enqueue(DialogResult.Yes)
                     Press(UCComEntry, "BtnSave")
                     relisted = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
+                    ' The row's delete button, confirmed, removes that transaction.
+                    Dim view = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                    view.FocusedRowHandle = Enumerable.Range(0, view.DataRowCount).First(Function(h) CStr(view.GetDataRow(h)("TrnID")) = trnId)
+                    Answers.Enqueue(DialogResult.Yes)
+                    UCComEntry.GetType().GetMethod("DeleteButton_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(UCComEntry, {Nothing, Nothing})
+                    afterDelete = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
+                    ' Add Record saves a new transaction, numbered by the server.
+                    WhenShown(Of ObreRo.FormRAGCommissionNewEntry)(Sub(entry)
+                                                                        Find(Of FendarenControls.FendarenLookUpEdit)(entry, "SourceCombox").EditValue = "ADHOC9"
+                                                                        Find(Of TextEdit)(entry, "ContractEdit").Text = trnId
+                                                                        Find(Of DateEdit)(entry, "TrnDateEdit").EditValue = New Date(2031, 3, 20)
+                                                                        Find(Of FendarenControls.FendarenLookUpEdit)(entry, "qAgentCodeCombox").EditValue = "AGT01"
+                                                                        Find(Of TextEdit)(entry, "CommAmtEdit").Text = "12.5"
+                                                                        Find(Of TextEdit)(entry, "MCommAmtEdit").Text = "12.5"
+                                                                        Find(Of FendarenControls.FendarenLookUpEdit)(entry, "CurrencyCombox").EditValue = "MYR"
+                                                                        Press(entry, "BtnSave")
+                                                                    End Sub)
+                    Find(Of ToolStrip)(UCComEntry, "ToolStrip").Items("AddRecordBtn").PerformClick()
                 End Sub)
         Assert.Equal({"Start date cannot be later than the end date."}, refusedMessages)
         Assert.Equal({"CM901", "CM902"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
@@ -335,7 +357,14 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal(150D, CDec(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = 'CM901'")(0)("CommAmt")))
         ' After saving, the screen lists the transactions again from the server, the new amount among them.
         Assert.Equal(95.5D, CDec(relisted.Select("TrnID = 'CM902'")(0)("CommAmt")))
-        Assert.Equal(2, relisted.Rows.Count)
+        Assert.Equal({"CM901", "CM902", trnId}, relisted.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
+        Assert.Contains("Selected row have been deleted.", Messages)
+        Assert.Empty(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = '" & trnId & "'"))
+        Assert.Contains("New record added successfully.", Messages)
+        Dim added As DataRow = AppServer.Store.Table("_AgentMiscCommTrn").Select("Contract = '" & trnId & "'").Single()
+        Assert.StartsWith("CM", CStr(added("TrnID")))
+        Assert.Equal(1, AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = '" & CStr(added("TrnID")) & "'").Length)
+        Assert.Equal({"CM901", "CM902"}, afterDelete.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
     End Sub
 
     <Fact>

@@ -1,4 +1,4 @@
-' Stand-in for the application server's SDFCPService: answers from the in-memory store.
+﻿' Stand-in for the application server's SDFCPService: answers from the in-memory store.
 Imports FendarenServiceRef.RS_SDFCP
 
 Namespace Services
@@ -7,6 +7,19 @@ Namespace Services
         Implements ISDFCPService
 
         Public Sub AddAgentMiscCommTrn(ByVal Table As DsProAgyBo._AgentMiscCommTrnDataTable) Implements ISDFCPService.AddAgentMiscCommTrn
+            ' A new transaction comes without its TrnID: the server numbers it on from the highest CM number stored.
+            Dim last As Integer = 0
+            For Each stored As DataRow In Store.Table("_AgentMiscCommTrn").Rows
+                Dim number As Integer
+                Dim id As String = Text(stored("TrnID"))
+                If id.StartsWith("CM") AndAlso Integer.TryParse(id.Substring(2), number) Then last = Math.Max(last, number)
+            Next
+            For Each row As DsProAgyBo._AgentMiscCommTrnRow In Table.Rows
+                If row.RowState = DataRowState.Added AndAlso String.IsNullOrWhiteSpace(row.TrnID) Then
+                    last += 1
+                    row.TrnID = "CM" & last
+                End If
+            Next
             Save(Table)
         End Sub
 
@@ -63,6 +76,11 @@ Namespace Services
         End Sub
 
         Public Sub DeleteAgentMiscCommTrn(ByVal deleteRowDataTable As DsProAgyBo._AgentMiscCommTrnDataTable) Implements ISDFCPService.DeleteAgentMiscCommTrn
+            ' The rows sent are the ones the user flagged for deletion: each is removed by its TrnID.
+            deleteRowDataTable.PrimaryKey = {deleteRowDataTable.Columns("TrnID")}
+            For Each row As DataRow In deleteRowDataTable.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).ToArray()
+                row.Delete()
+            Next
             Save(deleteRowDataTable)
         End Sub
 
@@ -111,7 +129,18 @@ Namespace Services
         End Function
 
         Public Function GetAgentAssetClassByAgentView(ByVal Code As String) As DsProAgyBo.spGetAgentAssetClassByAgentDataTable Implements ISDFCPService.GetAgentAssetClassByAgentView
-            Return FilteredFrom("_AgentAssetClassSdf", New DsProAgyBo.spGetAgentAssetClassByAgentDataTable)
+            ' One row per commission asset class: ticked (VetoFlag 1) where the agent holds it, with the agent's latest
+            ' "ALL" base rate of the class (none yet: the agent's start date and a zero rate).
+            Dim result As New DsProAgyBo.spGetAgentAssetClassByAgentDataTable
+            Dim start As Object = ToType(Desc("StartDate", "_AgentSdf", "qAgentCode", Code), GetType(Date))
+            For Each assetClass As DataRow In Table("_AgentCommAssetClassSdf").Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted)
+                Dim cls As String = Text(assetClass("qCommAssetClass"))
+                Dim rate As DataRow = Table("_AgentBaseRateChartSdf").Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qAgentCode"), Code) AndAlso Same(r("qCommAssetClass"), cls) AndAlso Same(r("AccountCAT"), "ALL")).OrderByDescending(Function(r) CDate(ToType(r("EffectiveDate"), GetType(Date)))).FirstOrDefault()
+                Dim held As Boolean = Table("_AgentAssetClassSdf").Rows.Cast(Of DataRow).Any(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qAgentCode"), Code) AndAlso Same(r("qComAssetClass"), cls))
+                result.Rows.Add(cls, Text(assetClass("CommAssetClassDesc")), If(held, 1, 0),
+                                If(rate Is Nothing, If(IsDBNull(start) OrElse start Is Nothing, Date.Today, start), ToType(rate("EffectiveDate"), GetType(Date))), If(rate Is Nothing, 0, ToType(rate("BaseRate"), GetType(Double))))
+            Next
+            Return result
         End Function
 
         Public Function GetAgentAssetClassDate(ByVal Code As String, ByVal StartDate As Date, ByVal CommAsset As String, ByVal arg3 As String) As DsProAgyBo._AgentBaseRateChartSdfDataTable Implements ISDFCPService.GetAgentAssetClassDate
@@ -425,6 +454,13 @@ Namespace Services
         Public Sub UpdateAgentMiscCommTrn(ByVal changes As DataTable) Implements ISDFCPService.UpdateAgentMiscCommTrn
             ' A transaction is known by its TrnID (the screen sends its own columns, such as Delete, too).
             If changes IsNot Nothing AndAlso changes.Columns.Contains("TrnID") Then changes.PrimaryKey = {changes.Columns("TrnID")}
+            ' Only the transaction's own columns are stored (the screen's Delete flag would come back on every listing).
+            Dim own As New DsProAgyBo._AgentMiscCommTrnDataTable
+            If changes IsNot Nothing Then
+                For Each column As DataColumn In changes.Columns.Cast(Of DataColumn).Where(Function(c) Not own.Columns.Contains(c.ColumnName)).ToArray()
+                    changes.Columns.Remove(column)
+                Next
+            End If
             Save(changes)
         End Sub
 
