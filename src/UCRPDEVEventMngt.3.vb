@@ -206,7 +206,7 @@ Partial Public Class UcRPDEVEventMngt
 
     Private Sub comboControl_ButtonPressed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
         Try
-            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Down Then
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
                 LoadCmbCtrl(sender)
                 sender.showpopup()
 

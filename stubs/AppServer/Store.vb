@@ -314,9 +314,30 @@ Public Module Store
         Dim kinds As MatchCollection = Regex.Matches(name, joinWord, RegexOptions.IgnoreCase)
         ' The table function listing a company's funds reads the fund table (the sample funds carry no company).
         If Regex.IsMatch(name, "^(dbo\.)?fn_GetFundListByCompany\('[^']*'\)$", RegexOptions.IgnoreCase) Then Return Table("aaAAAFundSdf")
-        ' A derived table, (SELECT ... FROM table ...) AS name, reads the table it selects from.
-        Dim derived As Match = Regex.Match(name, "^\(\s*select\s.+?\sfrom\s+(?:dbo\.)?(\w+)\b[^()]*\)\s*(?:as\s+)?\w+$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-        If derived.Success Then Return Table(derived.Groups(1).Value)
+        ' A derived table, (SELECT [DISTINCT] columns FROM tables [WHERE condition]) AS name, reads its
+        ' tables (joined; word aliases read as letters), keeps the rows the condition holds for (ignored
+        ' where it cannot be read) and with DISTINCT each set of its columns once.
+        Dim query As Match = Regex.Match(name, "^\(\s*select\s+(distinct\s+)?(.+?)\s+from\s+([^()]+?)(?:\s+where\s+(.+))?\)\s*(?:as\s+)?\w+$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        If query.Success Then
+            Dim inner As String = query.Groups(2).Value & " from " & query.Groups(3).Value & " where " & query.Groups(4).Value
+            Dim letter As Integer = 0
+            For Each aliasName As Match In Regex.Matches(query.Groups(3).Value, "\sas\s+([A-Za-z]\w+)\b", RegexOptions.IgnoreCase)
+                Dim code As String = "PQRSTUVWXYZ"(letter)
+                inner = Regex.Replace(inner, "\sas\s+" & aliasName.Groups(1).Value & "\b", " " & code, RegexOptions.IgnoreCase)
+                inner = Regex.Replace(inner, "\b" & aliasName.Groups(1).Value & "\.", code & ".", RegexOptions.IgnoreCase)
+                letter += 1
+            Next
+            Dim selectParts As Match = Regex.Match(inner, "^(.*) from (.*) where (.*)$", RegexOptions.Singleline)
+            Dim rows As DataTable = LookUpSource(Regex.Replace(selectParts.Groups(2).Value.Trim(), "^dbo\.", "", RegexOptions.IgnoreCase))
+            Dim view As New DataView(rows)
+            Try
+                view.RowFilter = StoreCondition(selectParts.Groups(3).Value)
+            Catch ex As Exception
+            End Try
+            Dim columns As String() = selectParts.Groups(1).Value.Split(","c).Select(Function(c) Unaliased(c.Trim())).Where(Function(c) rows.Columns.Contains(c)).ToArray()
+            If query.Groups(1).Success AndAlso columns.Length > 0 Then Return view.ToTable(True, columns)
+            Return view.ToTable()
+        End If
         If kinds.Count = 0 AndAlso Not Regex.IsMatch(name, "^\S+\s+[A-Za-z]$") Then Return Table(name)
 
         Dim tables As List(Of String) = parts.ToList()

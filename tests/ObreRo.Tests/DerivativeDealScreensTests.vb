@@ -42,23 +42,33 @@ Public Class DerivativeDealScreensTests
     End Sub
 
     ' DERIVATIVE > Derivative Event View: the same screen opened to look only: Enquiry lists the
-    ' events, and the panel of dates, fee and event buttons is hidden.
+    ' events, and the panel of dates, fee and event buttons is hidden; the Stock look-up lists the
+    ' master derivative holdings and a fund group narrows the list.
     <Fact>
     Public Sub DerivativeEventViewListsEventsWithoutTheExecutePanel()
         SignIn()
         Dim uc As New ObreRo.UcRPDEVEventMngt
         uc.set_Flag(True)
         Dim listed As List(Of String) = Nothing, panelShown As Boolean = True, buttonShown As Boolean = True
+        Dim stocks As List(Of String) = Nothing, ofGroup As List(Of String) = Nothing
         OpenTab(uc, "Derivative Event View", Sub()
                                                  Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbAgentCode").EditValue = "AGT01"
                                                  Press(uc, "btnEnquiry")
                                                  listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt"), "qStockCode")
                                                  panelShown = Find(Of Control)(uc, "PanelControl1").Visible
                                                  buttonShown = Find(Of Control)(uc, "btnExecuteCoupon").Visible
+                                                 PickFromList(uc, "cmbStockCode", "", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                 stocks = CType(Find(Of DevExpress.XtraEditors.LookUpEdit)(uc, "cmbStockCode").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qStockCode"))).ToList()
+                                                 PickFromList(uc, "cmbFundGroup", "GRP02", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                 Press(uc, "btnEnquiry")
+                                                 ofGroup = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt"), "qFundCode")
                                              End Sub)
         Assert.Empty(Messages)
         Assert.Contains("DDSSP01", listed)
         Assert.Contains("FKLI2603", listed)
+        ' The Stock look-up offers the master derivative holdings; fund group GRP02 holds FUND03 alone.
+        Assert.Equal({"DDSSP01"}, stocks.ToArray())
+        Assert.Equal({"FUND03"}, ofGroup.ToArray())
         Assert.False(panelShown)
         Assert.False(buttonShown)
     End Sub

@@ -34,7 +34,15 @@ Namespace Services
         End Function
 
         Public Function GenDerEvent(ByVal GetBoBizDate As Date, ByVal DerType As String, ByVal FundGroup As String, ByVal StockCode As String, ByVal FundCoID As String, ByVal AgentCode As String) As DsProDevBo.spGenDerEventDataTable Implements IRadarDerivativeService.GenDerEvent
-            Return Filtered(New DsProDevBo.spGenDerEventDataTable, "qStockCode", StockCode, "qAgentCode", AgentCode)
+            ' The derivative type is the stock's (aaDerSecurityPdf), the company the fund's, the group its funds' (ALLFUNDS: every fund).
+            Dim result As DsProDevBo.spGenDerEventDataTable = Filtered(New DsProDevBo.spGenDerEventDataTable, "qStockCode", StockCode, "qAgentCode", AgentCode)
+            Dim group As Object = If(Same(FundGroup, "ALLFUNDS"), Nothing, AllOr(FundGroup))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If (AllOr(DerType) IsNot Nothing AndAlso Not Same(Find("qDerType", "aaDerSecurityPdf", "qStockCode", row("qStockCode")), DerType)) OrElse
+                   (AllOr(FundCoID) IsNot Nothing AndAlso Not Same(Find("qCompanyID", "aaAAAFundSdf", "qFundCode", row("qFundCode")), FundCoID)) OrElse
+                   (group IsNot Nothing AndAlso CountRows("aaAAAFundGrpAssignSdf", "qFundGrpCode", group, "qFundCode", Text(row("qFundCode"))) = 0) Then result.Rows.Remove(row)
+            Next
+            Return result
         End Function
 
         Public Sub GENEvent(ByVal DtTempPT As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal NewStockCode As String, ByVal DerType As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal MaturityDate As Date, ByVal PurchaseDate As Date, ByVal RiskCP As String, ByVal TradeCP As String, ByVal Currency As String, ByVal AssetAccType As String, ByVal ParcelAve As String, ByVal ValMethod As String, ByVal InvType As String, ByVal Price As String, ByVal Yield As String, ByVal ExcelBasis As Integer, ByVal InterestRate As String, ByVal Frequency As String, ByVal LCD As Date, ByVal NCD As Date, ByVal FirstPmtDate As Date, ByVal PmtFormula As Integer, ByVal mmRemarks As String, ByVal arg27 As String) Implements IRadarDerivativeService.GENEvent
