@@ -208,6 +208,8 @@ Public Class ScreensOfPiece3Tests
                                 ' The logo chosen is kept (the store holds binary columns as base64 text).
                                 Assert.Equal(Convert.ToBase64String(IO.File.ReadAllBytes(logo)), Convert.ToString(saved("CompanyLogo")))
                             End Sub)
+        ' An image left in the temporary folder stalls Mono's file dialogs opened there later (thumbnails).
+        IO.File.Delete(logo)
     End Sub
 
     <Fact>
