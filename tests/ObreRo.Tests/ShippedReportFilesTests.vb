@@ -12,6 +12,8 @@ Public Class ShippedReportFilesTests
         Dim localReports As String = ObreRo.MainMdl.getLocalReportDirectory().Replace("\"c, "/"c)
         For Each name As String In {"Fund Valuation Sheet.xlsx", "Fendaren.xla", "newFendaren.xla"}
             If IO.File.Exists(IO.Path.Combine(localReports, name)) Then IO.File.Delete(IO.Path.Combine(localReports, name))
+            ' A copy an earlier test downloaded goes too, under the path as the program writes it.
+            If IO.File.Exists(IO.Path.Combine(ObreRo.MainMdl.getLocalReportDirectory(), name)) Then IO.File.Delete(IO.Path.Combine(ObreRo.MainMdl.getLocalReportDirectory(), name))
         Next
         Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'ExcelCopyFromShareFolder'")(0)
         Dim before As Object = setting("S_Value")
