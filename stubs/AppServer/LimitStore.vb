@@ -164,10 +164,10 @@ Public Module LimitStore
         Return True
     End Function
 
-    ''' <summary>The price limit of the stock for a buy (MAX_Price) or a sell (MIN_Price); 0 when none is set.</summary>
+    ''' <summary>The price limit of the stock for a buy (MAX_Price) or a sell (MIN_Price); -1 (no limit) when none is set.</summary>
     Public Function PriceLimit(ByVal stockCode As String, ByVal tranType As String) As Double
         Dim rows As DataRow() = StoreRows("_Limit_PriceLimitSdf", "qStockCode", stockCode).Rows.Cast(Of DataRow)().Where(AddressOf Active).ToArray()
-        If rows.Length = 0 Then Return 0
+        If rows.Length = 0 Then Return -1
         Return Num(rows(0)(If(tranType = "S", "MIN_Price", "MAX_Price")))
     End Function
 

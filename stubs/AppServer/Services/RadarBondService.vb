@@ -15,7 +15,8 @@ Namespace Services
                 Dim units As Double = If(DTView.Columns.Contains("AllocateUnit"), Num(row("AllocateUnit")), 0)
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
                        "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100),
-                       "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName)
+                       "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
+                       "Uploaded", If(DTView.Columns.Contains("UpFlag"), Text(row("UpFlag")), ""), "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName)
                 result.Merge(Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qBndTrnID", trnID))
             Next
             Return result
@@ -129,7 +130,20 @@ Namespace Services
         End Function
 
         Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlagwithHolding
-            Return Filtered(Table("FoBndPositionTrn").Clone())
+            ' The orders whose Uploaded flag is one of the flags ("OA|OK"), matching the code, stock and fund patterns.
+            Dim flags As String() = If(arg0, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
+            ' The amounts and dates the order screen computes with come typed.
+            Dim result As DataTable = Table("FoBndPositionTrn").Clone()
+            For Each column As DataColumn In result.Columns
+                If {"FaceValue", "Proceed", "BookValue", "AccInt", "AccruedInt", "Price", "Yield", "OrderPriceMin", "OrderPriceMax", "OrderYield", "OrderWSPrice", "OrderWSYield"}.Contains(column.ColumnName) Then column.DataType = GetType(Double)
+                If {"TradeDate", "ValueDate", "LCD", "NCD", "MaturityDate"}.Contains(column.ColumnName) Then column.DataType = GetType(Date)
+            Next
+            Filtered(result, "qTrnCode", arg1, "qStockCode", arg2, "qFundCode", arg3)
+            For Each row As DataRow In result.Select()
+                If Not result.Columns.Contains("Uploaded") OrElse Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) Then result.Rows.Remove(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetFoBndTranDuplicate(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal AllocateUnit As Integer, ByVal CalcPrice As Decimal, ByVal CalcMargin As Decimal, ByVal CounterParty As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranDuplicate
