@@ -4,7 +4,7 @@ Imports ObreRo
 Public Class StoppedJobsHTests
 
     ' PRIVATE BANKING > Bond Transaction, Order: the list holds the orders kept at OA or OK (a buy
-    ' order shows as Buy); picking one loads it on the screen, its Save turned to Update.
+    ' order shows as Buy); picking one loads it, and Update saves it over the stored order.
     <Fact>
     Public Sub BondTransactionLoadsAnOrderPickedAndUpdatesIt()
         SignIn()
@@ -13,6 +13,7 @@ Public Class StoppedJobsHTests
         Dim listed As List(Of String) = Nothing, modes As List(Of String) = Nothing, loaded As Integer = -1, caption As String = ""
         WhenShown(Of FormRBBndOrderTrans)(Sub(f)
                                               Dim grid As DevExpress.XtraGrid.GridControl = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcBndUploadedTrn")
+                                              If grid.DataSource Is Nothing Then Throw New Exception("unbound: " & String.Join(" | ", Messages))
                                               listed = ListedIn(grid, "qBndTrnID")
                                               modes = ListedIn(grid, "TranMode")
                                               Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -21,16 +22,26 @@ Public Class StoppedJobsHTests
                                               DoubleClickGrid(grid)
                                           End Sub)
         OpenTab(uc, "Bond Transaction Screen", Sub()
+                                                   ' The screen opens on Buy with the sell grid its designer set; choosing Sell, then Buy shows the buy grid.
+                                                   Dim mode As DevExpress.XtraEditors.ComboBoxEdit = Find(Of DevExpress.XtraEditors.ComboBoxEdit)(uc, "CmbBndTranMode")
+                                                   mode.SelectedIndex = 1
+                                                   mode.SelectedIndex = 0
                                                    Press(uc, "btnBndOrder")
                                                    Dim shown As DataTable = TryCast(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcBondPurchase").DataSource, DataTable)
                                                    If shown IsNot Nothing Then loaded = shown.Rows.Count
                                                    caption = Find(Of Control)(uc, "btnBondSave").Text
+                                                   Find(Of DevExpress.XtraEditors.MemoEdit)(uc, "MmEditRemark").Text = "Done at the client's price"
+                                                   Press(uc, "btnBondSave")
                                                End Sub)
         Assert.Contains("J39FBNDORD01", listed)
         Assert.DoesNotContain("BNDTRN01", listed)
         Assert.All(modes, Sub(m) Assert.Contains(m, {"Buy", "Sell"}))
         Assert.True(loaded = 1, String.Join(" | ", Messages))
         Assert.Equal("U&pdate", caption)
+        Assert.True(Messages.Contains("Updated Done"), String.Join(" | ", Messages))
+        Dim stored As DataRow() = AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = 'J39FBNDORD01'")
+        Assert.Equal(1, stored.Length)
+        Assert.Equal("Done at the client's price", CStr(stored(0)("Remarks")))
     End Sub
 
 End Class

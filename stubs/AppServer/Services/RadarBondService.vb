@@ -9,6 +9,8 @@ Namespace Services
         Public Function AddFoBndTransaction(ByVal DTView As DataTable, ByVal BndStock As String, ByVal TranMethod As Integer, ByVal TranType As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal StockCurrency As String, ByVal Coupon As Decimal, ByVal CalcBuyYield As Double, ByVal CounterParty As String, ByVal CalcPrice As Double, ByVal PriceMax As Decimal, ByVal LCD As Date, ByVal NCD As Date, ByVal FrontBack As Boolean, ByVal MaturityDate As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal DealDate2 As Date, ByVal CalcPrice2 As Double, ByVal CrossTrade As Integer, ByVal PriceType As String, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal arg25 As Boolean, ByVal arg26 As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.AddFoBndTransaction
             ' One order row per fund allocated, keyed by the row's instruction number; the rows saved are returned.
             Dim result As New dsProBndFo.FoBndPositionTrnDataTable
+            ' The rows of one save are one order (parcel): the trade screens pick it by its ParID.
+            Dim parID As String = NextNo("PAR")
             For Each row As DataRow In DTView.Rows
                 If row.RowState = DataRowState.Deleted OrElse Not DTView.Columns.Contains("qFundCode") OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim trnID As String = If(DTView.Columns.Contains("InstructionID") AndAlso Text(row("InstructionID")) <> "", Text(row("InstructionID")), "BNDTRN" & Table("FoBndPositionTrn").Rows.Count + 1)
@@ -16,7 +18,9 @@ Namespace Services
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
                        "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100),
                        "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
-                       "Uploaded", If(DTView.Columns.Contains("UpFlag"), Text(row("UpFlag")), ""), "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName)
+                       "Uploaded", If(DTView.Columns.Contains("UpFlag"), Text(row("UpFlag")), ""), "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName,
+                       "ParID", parID, "BookValue", If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100), "AccInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0), "AccruedInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0),
+                       "OrderPriceMin", CalcPrice, "OrderYield", CalcBuyYield, "OrderWSPrice", CalcPrice2, "OrderWSYield", 0, "LCD", LCD, "NCD", NCD)
                 result.Merge(Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qBndTrnID", trnID))
             Next
             Return result
@@ -28,12 +32,12 @@ Namespace Services
         End Function
 
         Public Sub AssignVetoandLimitTable(ByRef DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
-            ' Each fund's room under its limits for the bond (no rule: no limit) in the fund's
-            ' currency at rate 1; the veto passes.
+            ' Each fund's NAV (latest) and room under its limits for the bond (no rule: no limit) in
+            ' the fund's currency at rate 1; the veto passes.
             For Each column As String In {"Veto", "VetoErr"}
                 If Not DTSelect.Columns.Contains(column) Then DTSelect.Columns.Add(column, GetType(String))
             Next
-            For Each column As String In {"MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Proceed"}
+            For Each column As String In {"MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Proceed", "NAV"}
                 If Not DTSelect.Columns.Contains(column) Then DTSelect.Columns.Add(column, GetType(Double))
             Next
             If Not DTSelect.Columns.Contains("LimitFlag") Then DTSelect.Columns.Add("LimitFlag", GetType(Boolean))
@@ -42,6 +46,8 @@ Namespace Services
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim hasRule As Boolean, ruleMax As Double
                 Dim room As Double = AvailableLimit(Text(row("qFundCode")), BndStock, 0, hasRule, ruleMax)
+                Dim fundCode As String = Text(row("qFundCode"))
+                row("NAV") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
                 row("Veto") = "True"
                 row("VetoErr") = ""
                 row("MaxLimit") = room
@@ -59,8 +65,9 @@ Namespace Services
             For Each column As String In {"qFundCode", "qRepID", "InstructionID", "qInvType", "UpFlag"}
                 If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(column, GetType(String))
             Next
-            For Each column As String In {"AllocateUnit", "TTLUnit", "MarketValue", "WSCost", "PricetoClient", "YieldtoClient", "Proceed"}
-                If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(column, GetType(Double)).DefaultValue = 0.0
+            ' An amount column added to rows already there (an order picked) starts at 0 in them too.
+            For Each column As String In {"AllocateUnit", "TTLUnit", "MarketValue", "WSCost", "PricetoClient", "YieldtoClient", "Proceed", "AccruedInt", "OtherFees", "Adjustment", "WSProfit", "WSSettledValue", "UnitFaceValue"}
+                If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(New DataColumn(column, GetType(Double)) With {.DefaultValue = 0.0})
             Next
             AssignVetoandLimitTable(BndTrading, SelStkCode, Mode, Tenor, ImpairDate)
         End Sub
@@ -228,7 +235,20 @@ Namespace Services
         End Sub
 
         Public Sub UpdateFoBndTrnbyDT(ByVal BuySell As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcPrice2 As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal FundStaffID As String) Implements IRadarBondService.UpdateFoBndTrnbyDT
-            Save(BuySell)
+            ' Each stored order or trade sent (by qBndTrnID) takes the deal as amended on the screen;
+            ' its Uploaded flag becomes the limit check's (F, AB, BB) where the row carries one.
+            If Not BuySell.Columns.Contains("qBndTrnID") Then Return
+            Dim value As Func(Of DataRow, String, Object) = Function(r, c) If(BuySell.Columns.Contains(c), r(c), DBNull.Value)
+            For Each row As DataRow In BuySell.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
+                Dim trnID As String = Text(row("qBndTrnID"))
+                Dim stored As DataRow = Table("FoBndPositionTrn").Select().FirstOrDefault(Function(r) Same(r("qBndTrnID"), trnID))
+                If trnID = "" OrElse stored Is Nothing Then Continue For
+                Upsert("FoBndPositionTrn", 1, "qBndTrnID", trnID, "qFundCode", value(row, "qFundCode"), "qStockCode", BndStock, "TradeDate", DealDate, "ValueDate", ValueDate, "PaymentDate", ValueDate,
+                       "FaceValue", value(row, "AllocateUnit"), "Price", CalcPrice, "Yield", CalcBuyYield, "Proceed", value(row, "Proceed"), "BookValue", value(row, "MarketValue"), "AccInt", value(row, "AccruedInt"),
+                       "AccruedInt", value(row, "AccruedInt"), "LCD", LCD, "NCD", NCD, "StockCurrency", SettCurr, "qCPCode", CounterParty, "CrossTrade", CrossTrade, "Remarks", MmEditRemark, "CPDealerName", DealerName,
+                       "Uploaded", If(Text(value(row, "UpFlag")) <> "", value(row, "UpFlag"), stored("Uploaded")))
+            Next
         End Sub
 
         Public Sub UpdateFoBndTrnbyDTWS(ByVal DTFo As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcMargin As Decimal, ByVal calcMarginYield As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal Desc As String, ByVal AccDate As Date, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double) Implements IRadarBondService.UpdateFoBndTrnbyDTWS
