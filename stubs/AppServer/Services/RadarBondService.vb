@@ -15,11 +15,12 @@ Namespace Services
                 If row.RowState = DataRowState.Deleted OrElse Not DTView.Columns.Contains("qFundCode") OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim trnID As String = If(DTView.Columns.Contains("InstructionID") AndAlso Text(row("InstructionID")) <> "", Text(row("InstructionID")), "BNDTRN" & Table("FoBndPositionTrn").Rows.Count + 1)
                 Dim units As Double = If(DTView.Columns.Contains("AllocateUnit"), Num(row("AllocateUnit")), 0)
+                Dim cost As Double = If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100)
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
-                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100),
+                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", cost,
                        "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
                        "Uploaded", If(DTView.Columns.Contains("UpFlag"), Text(row("UpFlag")), ""), "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName,
-                       "ParID", parID, "BookValue", If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100), "AccInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0), "AccruedInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0),
+                       "qBndOrderID", trnID, "ParID", parID, "OrderUnitFaceValue", units, "Cost", cost, "BookValue", cost, "AccInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0), "AccruedInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0),
                        "OrderPriceMin", CalcPrice, "OrderYield", CalcBuyYield, "OrderWSPrice", CalcPrice2, "OrderWSYield", 0, "LCD", LCD, "NCD", NCD)
                 result.Merge(Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qBndTrnID", trnID))
             Next
@@ -137,7 +138,8 @@ Namespace Services
         End Function
 
         Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlagwithHolding
-            ' The orders whose Uploaded flag is one of the flags ("OA|OK"), matching the code, stock and fund patterns.
+            ' The orders (rows with an order number) whose Uploaded flag is one of the flags ("OA|OK"),
+            ' matching the code, stock and fund patterns.
             Dim flags As String() = If(arg0, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
             ' The amounts and dates the order screen computes with come typed.
             Dim result As DataTable = Table("FoBndPositionTrn").Clone()
@@ -147,7 +149,7 @@ Namespace Services
             Next
             Filtered(result, "qTrnCode", arg1, "qStockCode", arg2, "qFundCode", arg3)
             For Each row As DataRow In result.Select()
-                If Not result.Columns.Contains("Uploaded") OrElse Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) Then result.Rows.Remove(row)
+                If Not result.Columns.Contains("Uploaded") OrElse Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) OrElse Not result.Columns.Contains("qBndOrderID") OrElse If(Text(row("qBndOrderID")), "") = "" Then result.Rows.Remove(row)
             Next
             result.AcceptChanges()
             Return result
