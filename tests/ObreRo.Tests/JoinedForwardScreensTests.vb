@@ -15,7 +15,7 @@ Public Class JoinedForwardScreensTests
         OpenTab(uc, "Currency Forward Allocation", Sub()
                                                        WhenShown(Of FormCurrencyFwdDealEntry)(Sub(dialog)
                                                                                                   Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
-                                                                                                  groups = Column(grid, "qGroupID")
+                                                                                                  groups = ListedIn(grid, "qGroupID")
                                                                                                   Focus(grid, groups.IndexOf("FWDGRPJ1"))
                                                                                                   Press(dialog, "BtnOK")
                                                                                               End Sub)
@@ -32,14 +32,14 @@ Public Class JoinedForwardScreensTests
         OpenTab(uc, "Currency Forward Allocation", Sub()
                                                        WhenShown(Of FormCurrencyFwdHolding)(Sub(dialog)
                                                                                                 Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
-                                                                                                Dim ids = Column(grid, "qMasterID")
+                                                                                                Dim ids = ListedIn(grid, "qMasterID")
                                                                                                 Assert.Contains("FWDMSTJ2", ids)
                                                                                                 Focus(grid, ids.IndexOf("FWDMSTJ1"))
                                                                                                 Press(dialog, "BtnOK")
                                                                                             End Sub)
                                                        Press(uc, "btnListHolding")
                                                        Assert.Equal("FWD Close", uc.txtTrnCode.Text)
-                                                       Assert.Equal({"FWDMSTJ1"}, Column(uc.GridControl1, "qMasterID").ToArray())
+                                                       Assert.Equal({"FWDMSTJ1"}, ListedIn(uc.GridControl1, "qMasterID").ToArray())
                                                        Assert.Equal("CNFWDJ1", Find(Of TextEdit)(uc, "txtRefNo").Text)
                                                    End Sub)
     End Sub
@@ -52,7 +52,7 @@ Public Class JoinedForwardScreensTests
         OpenTab(myUc, "Currency Forward Deal Entry", Sub()
                                                          WhenShown(Of FormFWDTrnListing)(Sub(dialog)
                                                                                              Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
-                                                                                             Focus(grid, Column(grid, "qMasterID").IndexOf("FWDMSTJ2"))
+                                                                                             Focus(grid, ListedIn(grid, "qMasterID").IndexOf("FWDMSTJ2"))
                                                                                              Press(dialog, "BtnOK")
                                                                                          End Sub)
                                                          Press(myUc, "btnEdit")
@@ -70,7 +70,7 @@ Public Class JoinedForwardScreensTests
         OpenTab(myUc, "Currency Forward Deal Entry", Sub()
                                                          myUc.rgOpenClose.SelectedIndex = 1
                                                          WhenShown(Of FormCurrencyFwdHolding)(Sub(dialog)
-                                                                                                  Assert.Contains("FWDMSTJ1", Column(Find(Of GridControl)(dialog, "Grid_Data"), "qMasterID"))
+                                                                                                  Assert.Contains("FWDMSTJ1", ListedIn(Find(Of GridControl)(dialog, "Grid_Data"), "qMasterID"))
                                                                                                   Press(dialog, "BtnCancel")
                                                                                               End Sub)
                                                          Press(myUc, "btnListHolding")
@@ -85,12 +85,4 @@ Public Class JoinedForwardScreensTests
         Assert.True(rowHandle >= 0)
         CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = rowHandle
     End Sub
-
-    ''' <summary>The values of one column of the rows the grid shows.</summary>
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
-        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
-        Assert.NotNull(table)
-        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
-    End Function
 End Class

@@ -18,7 +18,7 @@ Public Class JoinedFxScreensTests
 
                                                    WhenShown(Of FormCshFOCurOrder)(Sub(dialog)
                                                                                         Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
-                                                                                        Dim groups = Column(grid, "qGroupID")
+                                                                                        Dim groups = ListedIn(grid, "qGroupID")
                                                                                         Assert.Contains("FXJGRP01", groups)
                                                                                         Assert.Contains("FXJGRP02", groups)
                                                                                         CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = groups.IndexOf("FXJGRP02")
@@ -28,8 +28,8 @@ Public Class JoinedFxScreensTests
                                                    Assert.Equal("FXJGRP02", Find(Of TextEdit)(myUc, "txtGroupID").Text)
                                                    Assert.Equal("Dealer Two", Find(Of TextEdit)(myUc, "txtTreasuryDealer").Text)
                                                    Dim orders As GridControl = Find(Of GridControl)(myUc, "GridControl1")
-                                                   Assert.Equal({"FXJCUR03"}, Column(orders, "qCurTrnID").ToArray())
-                                                   Assert.Equal({5000D}, Column(orders, "BuyAmt").Select(Function(a) CDec(a)).ToArray())
+                                                   Assert.Equal({"FXJCUR03"}, ListedIn(orders, "qCurTrnID").ToArray())
+                                                   Assert.Equal({5000D}, ListedIn(orders, "BuyAmt").Select(Function(a) CDec(a)).ToArray())
                                                End Sub)
     End Sub
 
@@ -42,23 +42,15 @@ Public Class JoinedFxScreensTests
         OpenTab(myUc, "Foreign Exchange Deal Entry", Sub()
                                                         WhenShown(Of FormCshFOCurOrderAllocation)(Sub(dialog)
                                                                                                       Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
-                                                                                                      Dim groups = Column(grid, "qGroupID")
+                                                                                                      Dim groups = ListedIn(grid, "qGroupID")
                                                                                                       CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = groups.IndexOf("FXJGRP01")
                                                                                                       Press(dialog, "BtnOK")
                                                                                                   End Sub)
                                                         Press(myUc, "btnList")
                                                         Assert.Equal("FXJGRP01", Find(Of TextEdit)(myUc, "txtGroupID").Text)
                                                         Dim deals As GridControl = Find(Of GridControl)(myUc, "gcFxTrn")
-                                                        Assert.Equal({"FUND01", "FUND02"}, Column(deals, "qFundCode").OrderBy(Function(f) f).ToArray())
-                                                        Assert.Equal({1000D, 3000D}, Column(deals, "BuyAmt").Select(Function(a) CDec(a)).OrderBy(Function(a) a).ToArray())
+                                                        Assert.Equal({"FUND01", "FUND02"}, ListedIn(deals, "qFundCode").OrderBy(Function(f) f).ToArray())
+                                                        Assert.Equal({1000D, 3000D}, ListedIn(deals, "BuyAmt").Select(Function(a) CDec(a)).OrderBy(Function(a) a).ToArray())
                                                     End Sub)
     End Sub
-
-    ''' <summary>The values of one column of the rows the grid shows.</summary>
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
-        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
-        Assert.NotNull(table)
-        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
-    End Function
 End Class

@@ -31,7 +31,7 @@ Public Class JoinedReportScreensTests
                         ClickOn(treeSdf, report.Bounds, MouseButtons.Right)
                         ClickOn(UC.TreeContextMenuStrip, UC.AddToFavoriteToolStripMenuItem.Bounds, MouseButtons.Left)
                         UC.TreeContextMenuStrip.Close()
-                        listed = Column(Find(Of GridControl)(Find(Of UCRRFav)(UC, "UCWidgetFAV"), "Grid_Data"), "qRptID")
+                        listed = ListedIn(Find(Of GridControl)(Find(Of UCRRFav)(UC, "UCWidgetFAV"), "Grid_Data"), "qRptID")
                     End Sub)
         Finally
             widgets.Rows.Remove(widget)
@@ -49,11 +49,4 @@ Public Class JoinedReportScreensTests
         wndProc.Invoke(target, {Message.Create(target.Handle, down, New IntPtr(If(button = MouseButtons.Right, 2, 1)), at)})
         wndProc.Invoke(target, {Message.Create(target.Handle, down + 1, IntPtr.Zero, at)})
     End Sub
-
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
-        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
-        Assert.NotNull(table)
-        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
-    End Function
 End Class

@@ -13,7 +13,7 @@ Public Class JoinedScreensTests
         Dim DisInstruction As New FormInstructionList
         DisInstruction.setProductType("DIS")
         Dim ids As List(Of String) = Nothing
-        OpenDialog(DisInstruction, Sub() ids = Column(Find(Of GridControl)(DisInstruction, "Grid_Data"), "qInstructionID"))
+        OpenDialog(DisInstruction, Sub() ids = ListedIn(Find(Of GridControl)(DisInstruction, "Grid_Data"), "qInstructionID"))
         Assert.Equal({"INSJ00001"}, ids.ToArray())
     End Sub
 
@@ -22,7 +22,7 @@ Public Class JoinedScreensTests
         SignIn()
         Dim frmTemp As New FormUserSessionManagement
         Dim times As List(Of Date) = Nothing
-        OpenDialog(frmTemp, Sub() times = Column(Find(Of GridControl)(frmTemp, "Grid_Data"), "Event_Time").Select(Function(t) CDate(t)).ToList())
+        OpenDialog(frmTemp, Sub() times = ListedIn(Find(Of GridControl)(frmTemp, "Grid_Data"), "Event_Time").Select(Function(t) CDate(t)).ToList())
         Assert.NotEmpty(times)
         Assert.Equal(times.OrderByDescending(Function(t) t).ToList(), times)
     End Sub
@@ -34,7 +34,7 @@ Public Class JoinedScreensTests
         Dim ucTemp As New UcRAGCampaignSDF
         OpenTab(ucTemp, "Campaign Setting", Sub()
                                                 Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                                Assert.Contains("CAMPAI01", Column(grid, "qCampaignCode"))
+                                                Assert.Contains("CAMPAI01", ListedIn(grid, "qCampaignCode"))
                                                 WhenShown(Of FormRAGCampaignSDF)(Sub(dialog)
                                                                                      Find(Of TextEdit)(dialog, "cmbCampaignCode").Text = code
                                                                                      Find(Of TextEdit)(dialog, "cmbDescription").Text = "Year end campaign"
@@ -47,12 +47,12 @@ Public Class JoinedScreensTests
                                                                                      Press(dialog, "btnSave")
                                                                                  End Sub)
                                                 Press(ucTemp, "BtnNew")
-                                                Assert.Contains(code, Column(grid, "qCampaignCode"))
+                                                Assert.Contains(code, ListedIn(grid, "qCampaignCode"))
                                                 Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                view.FocusedRowHandle = Column(grid, "qCampaignCode").IndexOf(code)
+                                                view.FocusedRowHandle = ListedIn(grid, "qCampaignCode").IndexOf(code)
                                                 Answers.Enqueue(DialogResult.Yes)
                                                 Press(ucTemp, "BtnDelete")
-                                                Assert.DoesNotContain(code, Column(grid, "qCampaignCode"))
+                                                Assert.DoesNotContain(code, ListedIn(grid, "qCampaignCode"))
                                             End Sub)
         Assert.Contains("Done!", Messages)
     End Sub
@@ -66,16 +66,16 @@ Public Class JoinedScreensTests
                                         Dim grid As GridControl = Find(Of GridControl)(uc, "Grid_Data")
                                         Find(Of TextEdit)(uc, "TxtSearch").Text = "FUND01"
                                         Press(uc, "BtnSearch")
-                                        Assert.Equal({"FUND01"}, Column(grid, "qFundCode").Distinct().ToArray())
-                                        CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = Column(grid, "qProExpensesCode").IndexOf("PROEXP01")
+                                        Assert.Equal({"FUND01"}, ListedIn(grid, "qFundCode").Distinct().ToArray())
+                                        CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(grid, "qProExpensesCode").IndexOf("PROEXP01")
                                         WhenShown(Of FormRProExpenses)(Sub(dialog)
                                                                            Assert.Equal("FUND01", Find(Of TextEdit)(dialog, "TxtFundCode").Text)
                                                                            Find(Of TextEdit)(dialog, "TxtPaymentAmount").Text = amount
                                                                            Press(dialog, "BtnSave")
                                                                        End Sub)
                                         Press(uc, "BtnEdit")
-                                        Dim amounts = Column(grid, "PaymentAmount")
-                                        Assert.Equal(CDec(amount), CDec(amounts(Column(grid, "qProExpensesCode").IndexOf("PROEXP01"))))
+                                        Dim amounts = ListedIn(grid, "PaymentAmount")
+                                        Assert.Equal(CDec(amount), CDec(amounts(ListedIn(grid, "qProExpensesCode").IndexOf("PROEXP01"))))
                                     End Sub)
     End Sub
 
@@ -86,16 +86,16 @@ Public Class JoinedScreensTests
         Dim ucTemp As New UcRAGUTFTrailerCommSdf
         OpenTab(ucTemp, "UTF Trailer Comm. Setting", Sub()
                                                          Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                                         CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = Column(grid, "qUTFComCategory").IndexOf("UTFC01")
+                                                         CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(grid, "qUTFComCategory").IndexOf("UTFC01")
                                                          WhenShown(Of FormRAGUTFTrailerCommSDF)(Sub(dialog)
                                                                                                     Assert.Equal(0.5D, CDec(Find(Of TextEdit)(dialog, "TxtTrailerRate").EditValue))
                                                                                                     Find(Of TextEdit)(dialog, "TxtTrailerRate").EditValue = rate
                                                                                                     Press(dialog, "btnSave")
                                                                                                 End Sub)
                                                          ucTemp.BtnEdit.PerformClick()
-                                                         Dim rates = Column(grid, "TrailerRate")
-                                                         Assert.Equal(rate, CDec(rates(Column(grid, "qUTFComCategory").IndexOf("UTFC01"))))
-                                                         Assert.Equal(0.25D, CDec(rates(Column(grid, "qUTFComCategory").IndexOf("UTFC02"))))
+                                                         Dim rates = ListedIn(grid, "TrailerRate")
+                                                         Assert.Equal(rate, CDec(rates(ListedIn(grid, "qUTFComCategory").IndexOf("UTFC01"))))
+                                                         Assert.Equal(0.25D, CDec(rates(ListedIn(grid, "qUTFComCategory").IndexOf("UTFC02"))))
                                                      End Sub)
     End Sub
 
@@ -132,7 +132,7 @@ Public Class JoinedScreensTests
         OpenTab(UCRPSpIndexGen, "Special Index Generation", Sub()
                                                                 WhenShown(Of FormIndexBasketDef)(Sub(dialog)
                                                                                                      Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
-                                                                                                     listed = Column(grid, "qIndexBenchmark")
+                                                                                                     listed = ListedIn(grid, "qIndexBenchmark")
                                                                                                      Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                                                                      view.SetRowCellValue(listed.IndexOf("INDEXB02"), "InceptionDate", #2026-07-01#)
                                                                                                      Press(dialog, "BtnSave")
@@ -154,21 +154,13 @@ Public Class JoinedScreensTests
                                                               Dim grid As GridControl = Find(Of GridControl)(UcInterSwitch, "gcData")
                                                               Dim mode As RadioGroup = Find(Of RadioGroup)(UcInterSwitch, "rgMode")
                                                               mode.SelectedIndex = 0
-                                                              switchOut = Column(grid, "qUTFTrnID")
+                                                              switchOut = ListedIn(grid, "qUTFTrnID")
                                                               mode.SelectedIndex = 1
-                                                              switchIn = Column(grid, "Switch")
+                                                              switchIn = ListedIn(grid, "Switch")
                                                               Press(UcInterSwitch, "btnUpdate")
                                                           End Sub)
         Assert.Equal({"UTFTRNJ01"}, switchOut.ToArray())
         Assert.Equal({60D, 30D}, switchIn.Select(Function(v) CDec(v)).ToArray())
         Assert.Contains("Total Inter-Switch In percentage must be 100%.", Messages)
     End Sub
-
-    ''' <summary>The values of one column of the rows the grid shows.</summary>
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
-        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
-        Assert.NotNull(table)
-        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
-    End Function
 End Class

@@ -54,14 +54,14 @@ Public Class ScreensOfPiece3Tests
         Dim oUC As New UCRoleList
         Tab(oUC, "Role Management", Sub()
                                         Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                        Assert.Contains("ADMIN", Column(grid._Grid, "qRoleID"))
-                                        Assert.Contains("AUDIT", Column(grid._Grid, "qRoleID"))
+                                        Assert.Contains("ADMIN", ListedIn(grid._Grid, "qRoleID"))
+                                        Assert.Contains("AUDIT", ListedIn(grid._Grid, "qRoleID"))
 
                                         ' Delete answered No keeps the role.
-                                        grid._GridView.FocusedRowHandle = Column(grid._Grid, "qRoleID").IndexOf("VIEWER")
+                                        grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qRoleID").IndexOf("VIEWER")
                                         Answers.Enqueue(DialogResult.No)
                                         grid._ToolBar.Items("ToolStripButton4").PerformClick()
-                                        Assert.Contains("VIEWER", Column(grid._Grid, "qRoleID"))
+                                        Assert.Contains("VIEWER", ListedIn(grid._Grid, "qRoleID"))
                                         Assert.Contains("Delete Request VIEWER?", Messages)
                                         Assert.Contains(StoreRows("_UserRole"), Function(r) Convert.ToString(r("qRoleID")) = "VIEWER")
                                     End Sub)
@@ -73,13 +73,13 @@ Public Class ScreensOfPiece3Tests
         Dim oUC As New UCUserList
         Tab(oUC, "User Management", Sub()
                                         Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                        Assert.Contains("admin", Column(grid._Grid, "U_ID"))
-                                        grid._GridView.FocusedRowHandle = Column(grid._Grid, "U_ID").IndexOf("leaver01")
+                                        Assert.Contains("admin", ListedIn(grid._Grid, "U_ID"))
+                                        grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "U_ID").IndexOf("leaver01")
                                         Answers.Enqueue(DialogResult.Yes)
                                         grid._ToolBar.Items("ToolStripButton4").PerformClick()
                                         Assert.Contains("Delete Request leaver01?", Messages)
-                                        Assert.DoesNotContain("leaver01", Column(grid._Grid, "U_ID"))
-                                        Assert.Contains("admin", Column(grid._Grid, "U_ID"))
+                                        Assert.DoesNotContain("leaver01", ListedIn(grid._Grid, "U_ID"))
+                                        Assert.Contains("admin", ListedIn(grid._Grid, "U_ID"))
                                         Assert.DoesNotContain(StoreRows("_User"), Function(r) Convert.ToString(r("U_ID")) = "leaver01")
                                         Assert.DoesNotContain(StoreRows("_User_UserRole"), Function(r) Convert.ToString(r("U_ID")) = "leaver01")
                                     End Sub)
@@ -91,8 +91,8 @@ Public Class ScreensOfPiece3Tests
         Dim oUC As New UCCDSBrokerList
         Tab(oUC, "CDS Broker", Sub()
                                    Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                   Assert.Contains("CDSACC01", Column(grid._Grid, "qCDSAcc"))
-                                   Assert.Contains("CDSACC02", Column(grid._Grid, "qCDSAcc"))
+                                   Assert.Contains("CDSACC01", ListedIn(grid._Grid, "qCDSAcc"))
+                                   Assert.Contains("CDSACC02", ListedIn(grid._Grid, "qCDSAcc"))
                                    Dim closedAfterSave As Boolean = False
                                    WhenShown(Of FormCDSBroker)(Sub(f)
                                                                    ' Nothing chosen: the rules stop the save before it asks.
@@ -115,7 +115,7 @@ Public Class ScreensOfPiece3Tests
                                                                End Sub)
                                    grid._ToolBar.Items("BtnNew1").PerformClick()
                                    Assert.True(closedAfterSave)
-                                   Assert.Contains("CDSACC03", Column(grid._Grid, "qCDSAcc"))
+                                   Assert.Contains("CDSACC03", ListedIn(grid._Grid, "qCDSAcc"))
                                    Assert.Contains(StoreRows("aaAAACDSBrokerSdf"), Function(r) Convert.ToString(r("qCDSAcc")) = "CDSACC03" AndAlso Convert.ToString(r("qCPCode")) = "BRK01" AndAlso Convert.ToString(r("qFundCode")) = "FUND03" AndAlso Convert.ToString(r("KeyInBy")) = "admin")
                                End Sub)
     End Sub
@@ -153,14 +153,14 @@ Public Class ScreensOfPiece3Tests
         Dim oUC As New UCFundList
         Tab(oUC, "Portfolio Fund SDF", Sub()
                                            Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                           Assert.Contains("FUND01", Column(grid._Grid, "qFundCode"))
-                                           Assert.Contains("FUND02", Column(grid._Grid, "qFundCode"))
-                                           Dim count As Integer = Column(grid._Grid, "qFundCode").Count
-                                           grid._GridView.FocusedRowHandle = Column(grid._Grid, "qFundCode").IndexOf("FUND02")
+                                           Assert.Contains("FUND01", ListedIn(grid._Grid, "qFundCode"))
+                                           Assert.Contains("FUND02", ListedIn(grid._Grid, "qFundCode"))
+                                           Dim count As Integer = ListedIn(grid._Grid, "qFundCode").Count
+                                           grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("FUND02")
                                            grid._ToolBar.Items("ToolStripButton4").PerformClick()
                                            Assert.Contains(MYLanguage.Str_RestrictDeleteFund, Messages)
                                            grid._ToolBar.Items("ToolStripButton2").PerformClick()
-                                           Assert.Equal(count, Column(grid._Grid, "qFundCode").Count)
+                                           Assert.Equal(count, ListedIn(grid._Grid, "qFundCode").Count)
                                            Assert.Contains(StoreRows("aaAAAFundSdf"), Function(r) Convert.ToString(r("qFundCode")) = "FUND02")
                                        End Sub)
     End Sub
@@ -176,7 +176,7 @@ Public Class ScreensOfPiece3Tests
         Dim oUC As New UCCompanyList
         Tab(oUC, "Company", Sub()
                                 Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                Assert.Contains("FDR", Column(grid._Grid, "qCompanyID"))
+                                Assert.Contains("FDR", ListedIn(grid._Grid, "qCompanyID"))
                                 Dim refusedOn As String = Nothing, finishedOn As String = Nothing
                                 WhenShown(Of FormCompanyWizard)(Sub(f)
                                                                     Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
@@ -201,7 +201,7 @@ Public Class ScreensOfPiece3Tests
                                 Assert.Equal("CompanyMainPage", refusedOn)
                                 Assert.Equal("CompletionWizardPage", finishedOn)
                                 Assert.Contains(MYLanguage.Str_SuccessfullySaved, Messages)
-                                Assert.Contains(companyID, Column(grid._Grid, "qCompanyID"))
+                                Assert.Contains(companyID, ListedIn(grid._Grid, "qCompanyID"))
                                 Dim saved As DataRow = StoreRows("aaAAACompanySdf").Single(Function(r) Convert.ToString(r("qCompanyID")) = companyID)
                                 Assert.Equal("Test Company " & companyID, Convert.ToString(saved("CompanyName")))
                                 Assert.Equal("MY", Convert.ToString(saved("qCountryID")))
@@ -221,9 +221,9 @@ Public Class ScreensOfPiece3Tests
                                                Find(Of LookUpEdit)(oUC, "cmbFundCode").EditValue = "FUND04"
                                                Press(oUC, "btnEnquiry")
                                                Dim grid As GridControl = Find(Of GridControl)(oUC, "gcBndImpairment")
-                                               Dim holdings As List(Of String) = Column(grid, "qMasterID")
+                                               Dim holdings As List(Of String) = ListedIn(grid, "qMasterID")
                                                Assert.Contains("BNDIMP0001", holdings)
-                                               Assert.DoesNotContain(Column(grid, "qFundCode"), Function(f) f <> "FUND04")
+                                               Assert.DoesNotContain(ListedIn(grid, "qFundCode"), Function(f) f <> "FUND04")
                                                Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                view.FocusedRowHandle = holdings.IndexOf("BNDIMP0001")
                                                Dim titled As String = Nothing, stayed As Boolean = False, closed As Boolean = False
@@ -243,7 +243,7 @@ Public Class ScreensOfPiece3Tests
                                                Assert.True(closed)
                                                Assert.Equal({MYLanguage.Str_InvalidPriceContent, MYLanguage.Str_BondImpairmentdone}, Messages.ToArray())
                                                ' The list is asked again after the dialog.
-                                               Assert.Contains("BNDIMP0001", Column(grid, "qMasterID"))
+                                               Assert.Contains("BNDIMP0001", ListedIn(grid, "qMasterID"))
                                            End Sub)
     End Sub
 
@@ -266,7 +266,7 @@ Public Class ScreensOfPiece3Tests
                                          Press(oUC, "btnView")
                                          Assert.Equal(2, Messages.Count)
                                          Dim grid As GridControl = Find(Of GridControl)(oUC, "gcAccMov")
-                                         Assert.Equal({"1100-100", "4100-200"}, Column(grid, "GLCode").OrderBy(Function(c) c).ToArray())
+                                         Assert.Equal({"1100-100", "4100-200"}, ListedIn(grid, "GLCode").OrderBy(Function(c) c).ToArray())
                                          ChooseFile(file)
                                          Press(oUC, "btnExport")
                                      End Sub)
@@ -645,10 +645,6 @@ Public Class ScreensOfPiece3Tests
         combo.EditValue = value
         Assert.Equal(value, combo.EditValue)
     End Sub
-
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
-    End Function
 
     ''' <summary>The wizard's command button that shows the given text.</summary>
     Private Shared Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button

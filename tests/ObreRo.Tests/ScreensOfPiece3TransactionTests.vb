@@ -17,7 +17,7 @@ Public Class ScreensOfPiece3TransactionTests
                                       ' No counterparty chosen: nothing is listed.
                                       Assert.Null(grid.DataSource)
                                       Pick(oUC, "CmbCPCode", "BRK01")
-                                      Assert.Equal(New String() {"CNT00001", "CNT00002"}, Column(grid, "qEventTrxID").ToArray())
+                                      Assert.Equal(New String() {"CNT00001", "CNT00002"}, ListedIn(grid, "qEventTrxID").ToArray())
 
                                       Dim view As GridView = Find(Of GridControl)(oUC, "GridTran").MainView
                                       view.SetRowCellValue(1, "ContractNote", "CN-H19B-0002")
@@ -40,7 +40,7 @@ Public Class ScreensOfPiece3TransactionTests
         Tab(oUC, "Freezing Bonus Unit Screen", Sub()
                                                    Dim grid As GridControl = Find(Of GridControl)(oUC, "GridFreeze")
                                                    TypeInto(Find(Of LookUpEdit)(oUC, "CmbFreezeStock"), "5347")
-                                                   Assert.Equal(New String() {"FRZM0001", "FRZM0002"}, Column(grid, "qMasterID").ToArray())
+                                                   Assert.Equal(New String() {"FRZM0001", "FRZM0002"}, ListedIn(grid, "qMasterID").ToArray())
 
                                                    ' Nothing frozen on the second holding yet: unfreezing it is refused.
                                                    Dim view As GridView = grid.MainView
@@ -81,8 +81,8 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Pick(oUC, "cmbStockCode", "5347")
                                                         Press(oUC, "btnListTran")
                                                         ' The deals traded from that date on, the settled one marked.
-                                                        Assert.Equal(New String() {"REVT0001", "REVT0002"}, Column(grid, "qEventTrxID").ToArray())
-                                                        Assert.Equal(New String() {"True", "False"}, Column(grid, "Settled").ToArray())
+                                                        Assert.Equal(New String() {"REVT0001", "REVT0002"}, ListedIn(grid, "qEventTrxID").ToArray())
+                                                        Assert.Equal(New String() {"True", "False"}, ListedIn(grid, "Settled").ToArray())
 
                                                         ' While the end of day integration has not completed, nothing is reversed.
                                                         eodDone("S_Value") = "False"
@@ -102,7 +102,7 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Press(oUC, "btnReverse")
                                                         Assert.Contains("1" & MYLanguage.Str_TransactionReversed, Messages)
                                                         ' Listed again, the reversed deal is gone.
-                                                        Assert.Equal(New String() {"REVT0001"}, Column(grid, "qEventTrxID").ToArray())
+                                                        Assert.Equal(New String() {"REVT0001"}, ListedIn(grid, "qEventTrxID").ToArray())
                                                     End Sub)
         Finally
             eodDone("S_Value") = eodBefore
@@ -141,7 +141,7 @@ Public Class ScreensOfPiece3TransactionTests
                                          ' The screen is cleared for the next one, and the list shows the reservation saved.
                                          Assert.Equal("", amount.Text)
                                          Press(oUC, "btnList")
-                                         Assert.Contains("H19B reserve", Column(Find(Of GridControl)(oUC, "gcCshTrn"), "Remarks"))
+                                         Assert.Contains("H19B reserve", ListedIn(Find(Of GridControl)(oUC, "gcCshTrn"), "Remarks"))
                                      End Sub)
     End Sub
 
@@ -153,15 +153,15 @@ Public Class ScreensOfPiece3TransactionTests
                                              Dim grid As GridControl = Find(Of GridControl)(oUC, "GridControlExeCorpEvt")
                                              Find(Of DateEdit)(oUC, "dtExDate").DateTime = #11/5/2026#
                                              Press(oUC, "btnCorpRefresh")
-                                             Assert.Equal(New String() {"EVH19B01", "EVH19B02"}, Column(grid, "DECLAREID").ToArray())
-                                             Assert.Equal(New String() {"F", "F"}, Column(grid, "DECSTATUS").ToArray())
-                                             Assert.Equal("Malayan Banking Berhad", Column(grid, "StockName")(0))
+                                             Assert.Equal(New String() {"EVH19B01", "EVH19B02"}, ListedIn(grid, "DECLAREID").ToArray())
+                                             Assert.Equal(New String() {"F", "F"}, ListedIn(grid, "DECSTATUS").ToArray())
+                                             Assert.Equal("Malayan Banking Berhad", ListedIn(grid, "StockName")(0))
 
                                              ' The first is generated; its settlement currency, missing, is taken from its stock.
                                              Dim view As GridView = grid.MainView
                                              view.SetRowCellValue(0, "Select", True)
                                              Press(oUC, "btnGenerate")
-                                             Assert.Equal(New String() {"T", "F"}, Column(grid, "DECSTATUS").ToArray())
+                                             Assert.Equal(New String() {"T", "F"}, ListedIn(grid, "DECSTATUS").ToArray())
                                              Dim generated As DataRow = StoreRows("BoEqtEvtDeclareTrn").Single(Function(r) Convert.ToString(r("qEvtDeclareID")) = "EVH19B01")
                                              Assert.Equal("MYR", Convert.ToString(generated("SettleCurr")))
                                              ' Its dividend is booked for the fund holding the stock the day before: 20,000 units at 0.12 %.
@@ -174,7 +174,7 @@ Public Class ScreensOfPiece3TransactionTests
                                              view.SetRowCellValue(1, "Select", True)
                                              Answers.Enqueue(DialogResult.Yes)
                                              Press(oUC, "btnDelete")
-                                             Assert.Equal(New String() {"EVH19B01"}, Column(grid, "DECLAREID").ToArray())
+                                             Assert.Equal(New String() {"EVH19B01"}, ListedIn(grid, "DECLAREID").ToArray())
                                              Assert.DoesNotContain(StoreRows("BoEqtEvtDeclareTrn"), Function(r) Convert.ToString(r("qEvtDeclareID")) = "EVH19B02")
                                          End Sub)
     End Sub
@@ -189,9 +189,9 @@ Public Class ScreensOfPiece3TransactionTests
                                         Find(Of DateEdit)(oUC, "dtTradeDate").DateTime = #11/16/2026#
                                         Press(oUC, "btnSearch")
                                         ' The placement matured before that day is not listed; the rate shows in percent.
-                                        Assert.Equal(New String() {"CSHH19B01"}, Column(grid, "qMasterID").ToArray())
-                                        Assert.Equal(3.5D, CDec(Column(grid, "PurchaseYTM")(0)))
-                                        Assert.Equal("FDP", Column(grid, "qCshType")(0))
+                                        Assert.Equal(New String() {"CSHH19B01"}, ListedIn(grid, "qMasterID").ToArray())
+                                        Assert.Equal(3.5D, CDec(ListedIn(grid, "PurchaseYTM")(0)))
+                                        Assert.Equal("FDP", ListedIn(grid, "qCshType")(0))
 
                                         ' Nothing selected: nothing is changed.
                                         Press(oUC, "btnUpdate")
@@ -231,12 +231,12 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Find(Of ComboBoxEdit)(oUC, "CmbLedgerType").SelectedIndex = 0
                                                         ' No amount: the line is not added.
                                                         Press(oUC, "btnAddLedger")
-                                                        Assert.Empty(Column(grid, "GLCode"))
+                                                        Assert.Empty(ListedIn(grid, "GLCode"))
 
                                                         Find(Of CalcEdit)(oUC, "calAmount").Value = 1200.5D
                                                         Press(oUC, "btnAddLedger")
-                                                        Assert.Equal(New String() {"610190"}, Column(grid, "Account").ToArray())
-                                                        Assert.EndsWith("-MYR001-610190", Column(grid, "GLCode")(0))
+                                                        Assert.Equal(New String() {"610190"}, ListedIn(grid, "Account").ToArray())
+                                                        Assert.EndsWith("-MYR001-610190", ListedIn(grid, "GLCode")(0))
                                                         ' One side only: out of balance by the amount, and it is not saved.
                                                         Assert.Equal(1200.5D, Find(Of CalcEdit)(oUC, "calOutOfBalance").Value)
                                                         Press(oUC, "btnMJournalSave")
@@ -260,7 +260,7 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Assert.Equal(New Decimal() {1200.5D, -1200.5D}, saved.Select(Function(r) Convert.ToDecimal(r("Amount"))).ToArray())
                                                         Assert.All(saved, Sub(r) Assert.Equal("P", Convert.ToString(r("ApprovalStatus"))))
                                                         ' The screen is cleared for the next journal.
-                                                        Assert.Empty(Column(grid, "GLCode"))
+                                                        Assert.Empty(ListedIn(grid, "GLCode"))
                                                     End Sub)
         Finally
             eodDone("S_Value") = eodBefore
@@ -275,9 +275,9 @@ Public Class ScreensOfPiece3TransactionTests
                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcMMUpliftTrn")
                                         Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
                                         ' Repos are listed first; deposits when Fixed Deposit is chosen.
-                                        Assert.Equal(New String() {"RPH19C01", "RPH19C02"}, Column(grid, "qMasterID").ToArray())
+                                        Assert.Equal(New String() {"RPH19C01", "RPH19C02"}, ListedIn(grid, "qMasterID").ToArray())
                                         Find(Of RadioGroup)(oUC, "rgMMType").SelectedIndex = 1
-                                        Assert.Equal(New String() {"FDH19C01"}, Column(grid, "qMasterID").ToArray())
+                                        Assert.Equal(New String() {"FDH19C01"}, ListedIn(grid, "qMasterID").ToArray())
                                         Find(Of RadioGroup)(oUC, "rgMMType").SelectedIndex = 0
 
                                         ' Nothing ticked: nothing is uplifted.
@@ -298,7 +298,7 @@ Public Class ScreensOfPiece3TransactionTests
                                         Assert.Equal(150.75D, Convert.ToDecimal(uplifted("AccruedInterest")))
                                         Assert.Equal(bizDate.Date, CDate(uplifted("MaturityDate")).Date)
                                         ' Listed again, the uplifted repo is gone.
-                                        Assert.Equal(New String() {"RPH19C02"}, Column(grid, "qMasterID").ToArray())
+                                        Assert.Equal(New String() {"RPH19C02"}, ListedIn(grid, "qMasterID").ToArray())
                                     End Sub)
     End Sub
 
@@ -351,10 +351,10 @@ Public Class ScreensOfPiece3TransactionTests
                                                      Dim grid As GridControl = Find(Of GridControl)(oUC, "gcUnsettleTran")
                                                      Pick(oUC, "CmbProductType", "EQT")
                                                      Press(oUC, "btnListTran")
-                                                     Dim listed As List(Of String) = Column(grid, "qEventTrxID")
+                                                     Dim listed As List(Of String) = ListedIn(grid, "qEventTrxID")
                                                      Assert.Contains("STLH19C01", listed)
                                                      Assert.Contains("STLH19C02", listed)
-                                                     Assert.All(Column(grid, "qProductType"), Sub(p) Assert.Equal("EQT", p))
+                                                     Assert.All(ListedIn(grid, "qProductType"), Sub(p) Assert.Equal("EQT", p))
 
                                                      Dim row As Integer = listed.IndexOf("STLH19C02")
                                                      TickCell(grid, row, "Selection")
@@ -367,8 +367,8 @@ Public Class ScreensOfPiece3TransactionTests
                                                      Press(oUC, "btnSaveSett")
                                                      Assert.Contains(String.Format(MYLanguage.Str_TotalSettledRecords, 1), Messages)
                                                      ' Listed again, the settled trade is gone and the other stays.
-                                                     Assert.DoesNotContain("STLH19C02", Column(grid, "qEventTrxID"))
-                                                     Assert.Contains("STLH19C01", Column(grid, "qEventTrxID"))
+                                                     Assert.DoesNotContain("STLH19C02", ListedIn(grid, "qEventTrxID"))
+                                                     Assert.Contains("STLH19C01", ListedIn(grid, "qEventTrxID"))
                                                  End Sub)
         Finally
             eodDone("S_Value") = eodBefore
@@ -516,10 +516,6 @@ Public Class ScreensOfPiece3TransactionTests
     Private Shared Sub RaiseButtonClick(ByVal editor As Repository.RepositoryItemButtonEdit, ByVal button As Controls.EditorButton)
         GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, New Object() {editor, New Controls.ButtonPressedEventArgs(button)})
     End Sub
-
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
-    End Function
 
     Private Shared Function StoreRows(ByVal table As String) As DataRow()
         Return AppServer.Store.Table(table).Select()

@@ -15,12 +15,12 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UCRPAgentList
         Tab(ucTemp, "Agent List", Sub()
                                           Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                          Dim codes As List(Of String) = Column(grid, "qAgentCode")
+                                          Dim codes As List(Of String) = ListedIn(grid, "qAgentCode")
                                           Assert.Contains("AGT01", codes)
                                           Assert.Contains("AGT02", codes)
                                           Find(Of TextEdit)(ucTemp, "TxtSearch").Text = "AGT02"
                                           Press(ucTemp, "BtnSearch")
-                                          Assert.Equal(New String() {"AGT02"}, Column(grid, "qAgentCode").ToArray())
+                                          Assert.Equal(New String() {"AGT02"}, ListedIn(grid, "qAgentCode").ToArray())
                                           ' Edit opens the agent's form on the listed agent; a changed name saves and is listed again.
                                           Dim name As String = "Agent " & Guid.NewGuid().ToString("N").Substring(0, 6)
                                           OnDialog(Of FormAgent)(Sub(dialog)
@@ -31,7 +31,7 @@ Public Class ScreensOfPiece8Tests
                                           Assert.Contains(Messages, Function(m) m.StartsWith("Data Successfully Saved!"))
                                           Assert.Equal(name, Convert.ToString(StoreRows("_AgentSdf").Single(Function(r) Convert.ToString(r("qAgentCode")) = "AGT02")("AgentName")))
                                           Press(ucTemp, "BtnSearch")
-                                          Assert.Contains(name, Column(grid, "AgentName"))
+                                          Assert.Contains(name, ListedIn(grid, "AgentName"))
                                       End Sub)
     End Sub
 
@@ -42,7 +42,7 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRAGChargeCodeSDF
         Tab(ucTemp, "Charge Code", Sub()
                                            Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                           Assert.Contains("CHG01", Column(grid, "qChargeCode"))
+                                           Assert.Contains("CHG01", ListedIn(grid, "qChargeCode"))
                                            ' New opens the entry dialog: first saved with the code left empty
                                            ' (its validation refuses it), then filled in and saved.
                                            OnDialog(Of FormRAGChargeCodeSDF)(Sub(dialog)
@@ -62,7 +62,7 @@ Public Class ScreensOfPiece8Tests
                                            Dim saved As DataRow = StoreRows("_AgentChargeCodeSdf").Single(Function(r) Convert.ToString(r("qChargeCode")) = code)
                                            Assert.Equal(300D, CDec(saved("Maximum")))
                                            Assert.Equal(0.2D, CDec(saved("ChargeRate4")))
-                                           Assert.Contains(code, Column(grid, "qChargeCode"))
+                                           Assert.Contains(code, ListedIn(grid, "qChargeCode"))
 
                                        End Sub)
     End Sub
@@ -73,10 +73,10 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRAGAgentCommCatSDF
         Tab(ucTemp, "Agent Commission Category", Sub()
                                                      Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                                     Assert.Contains("AGENTC01", Column(grid, "qAgentComCategory"))
+                                                     Assert.Contains("AGENTC01", ListedIn(grid, "qAgentComCategory"))
                                                      Find(Of TextEdit)(ucTemp, "TxtSearch").Text = "P8CAT"
                                                      Press(ucTemp, "BtnSearch")
-                                                     Assert.Equal(New String() {"AGENCY01", "AGENCY02"}, Column(grid, "qAgencyCode").OrderBy(Function(c) c).ToArray())
+                                                     Assert.Equal(New String() {"AGENCY01", "AGENCY02"}, ListedIn(grid, "qAgencyCode").OrderBy(Function(c) c).ToArray())
                                                  End Sub)
     End Sub
 
@@ -88,11 +88,11 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRAGCommChartSdf
         Tab(ucTemp, "Commission Chart", Sub()
                                             Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                            Assert.Equal(New String() {"AGENTC01", "AGENTC02"}, Column(grid, "qAgentComCategory").Where(Function(c) c.StartsWith("AGENTC")).OrderBy(Function(c) c).ToArray())
-                                            Assert.Contains("BND", Column(grid, "qCommAssetClass"))
+                                            Assert.Equal(New String() {"AGENTC01", "AGENTC02"}, ListedIn(grid, "qAgentComCategory").Where(Function(c) c.StartsWith("AGENTC")).OrderBy(Function(c) c).ToArray())
+                                            Assert.Contains("BND", ListedIn(grid, "qCommAssetClass"))
                                             DeleteListed(ucTemp, grid, "qAgentComCategory", category)
                                             Assert.DoesNotContain(StoreRows("_AgentCommChartSdf"), Function(r) Convert.ToString(r("qAgentComCategory")) = category)
-                                            Assert.DoesNotContain(category, Column(grid, "qAgentComCategory"))
+                                            Assert.DoesNotContain(category, ListedIn(grid, "qAgentComCategory"))
                                         End Sub)
     End Sub
 
@@ -104,11 +104,11 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRAGTrailerCommSDF
         Tab(ucTemp, "Trailer Commission", Sub()
                                               Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                              Assert.Contains("AGENTC01", Column(grid, "qAgentComCategory"))
-                                              Assert.Contains("USD", Column(grid, "qCurrencyCode"))
+                                              Assert.Contains("AGENTC01", ListedIn(grid, "qAgentComCategory"))
+                                              Assert.Contains("USD", ListedIn(grid, "qCurrencyCode"))
                                               DeleteListed(ucTemp, grid, "qAgentComCategory", category)
                                               Assert.DoesNotContain(StoreRows("_AgentTrailerCommSdf"), Function(r) Convert.ToString(r("qAgentComCategory")) = category)
-                                              Assert.DoesNotContain(category, Column(grid, "qAgentComCategory"))
+                                              Assert.DoesNotContain(category, ListedIn(grid, "qAgentComCategory"))
                                           End Sub)
     End Sub
 
@@ -122,11 +122,11 @@ Public Class ScreensOfPiece8Tests
         Tab(ucTemp, "Agent Pair", Sub()
                                       Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
                                       Press(ucTemp, "btnList")
-                                      Assert.Contains("AGT01", Column(grid, "qAgentCode"))
-                                      Assert.Contains("AGT02", Column(grid, "qAgentCode"))
+                                      Assert.Contains("AGT01", ListedIn(grid, "qAgentCode"))
+                                      Assert.Contains("AGT02", ListedIn(grid, "qAgentCode"))
                                       DeleteListed(ucTemp, grid, "qSubAgentCode", subAgent)
                                       Assert.DoesNotContain(StoreRows("_AgentMasterHst"), Function(r) Convert.ToString(r("qSubAgentCode")) = subAgent)
-                                      Assert.DoesNotContain(subAgent, Column(grid, "qSubAgentCode"))
+                                      Assert.DoesNotContain(subAgent, ListedIn(grid, "qSubAgentCode"))
                                   End Sub)
     End Sub
 
@@ -139,7 +139,7 @@ Public Class ScreensOfPiece8Tests
                                          CType(Find(Of Control)(ucTemp, "CmbAgentCode"), Object).EditValue = "AGT01"
                                          Press(ucTemp, "BtnSearch")
                                          Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GCAgentListing")
-                                         Assert.Equal(New String() {"AGT01"}, Column(grid, "qAgentCode").ToArray())
+                                         Assert.Equal(New String() {"AGT01"}, ListedIn(grid, "qAgentCode").ToArray())
                                      End Sub)
     End Sub
 
@@ -188,7 +188,7 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcUTFHomeIncomeDistMethod
         Tab(ucTemp, "Income Distribution Method", Sub()
                                                       Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                                      Dim stocks As List(Of String) = Column(grid, "qStockCode")
+                                                      Dim stocks As List(Of String) = ListedIn(grid, "qStockCode")
                                                       Assert.Equal(2, stocks.Where(Function(c) c = "P8UTF").Count())
                                                   End Sub)
     End Sub
@@ -249,7 +249,7 @@ Public Class ScreensOfPiece8Tests
                                               ' the list gives one row a fund, its holding lines summed (2,000 + 1,000 units).
                                               Assert.Equal("FUND03", Find(Of Control)(ucTemp, "LblFundD").Text)
                                               Dim grid As GridControl = Find(Of GridControl)(ucTemp, "grpEnquiry")
-                                              Assert.Equal(New String() {"FUND03"}, Column(grid, "FundCode").ToArray())
+                                              Assert.Equal(New String() {"FUND03"}, ListedIn(grid, "FundCode").ToArray())
                                               Assert.Equal(3000D, CDec(CType(grid.DataSource, DataTable).Rows(0)("TotalUnit")))
                                               Assert.Empty(Messages)
                                           End Sub)
@@ -292,7 +292,7 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcXenos
         Tab(ucTemp, "Xenos Integration", Sub()
                                              Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridException")
-                                             Assert.Contains("XTR8001", Column(grid, "qUniqueRef"))
+                                             Assert.Contains("XTR8001", ListedIn(grid, "qUniqueRef"))
                                              Press(ucTemp, "BtnSaveFixes")
                                              Assert.Contains("Fixes on Exception Saved. Please Proceed with Batch Processing", Messages)
                                          End Sub)
@@ -312,16 +312,16 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRAGAgentProcess
         Tab(ucTemp, "Month End Agent Process", Sub()
                                                    Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                                   Assert.Equal(New String() {"Pending"}, Column(grid, "col_Message").ToArray())
+                                                   Assert.Equal(New String() {"Pending"}, ListedIn(grid, "col_Message").ToArray())
                                                    ' A close still open on another date is refused.
                                                    Find(Of BaseEdit)(ucTemp, "dtEndOfMonth").EditValue = closeDate.AddDays(-3)
                                                    Press(ucTemp, "BtnStart")
                                                    Assert.Contains(closeDate.ToString("dd-MMM-yyyy") & " closing not complete! Please complete all the End of Month Processes for " & closeDate.ToString("dd-MMM-yyyy") & "!", Messages)
-                                                   Assert.Equal(New String() {"Pending"}, Column(grid, "col_Message").ToArray())
+                                                   Assert.Equal(New String() {"Pending"}, ListedIn(grid, "col_Message").ToArray())
                                                    Find(Of BaseEdit)(ucTemp, "dtEndOfMonth").EditValue = closeDate
                                                    Press(ucTemp, "BtnStart")
                                                    Assert.Contains("Month End Batch Process Completed", Messages)
-                                                   Assert.Equal(New String() {"100% Completed"}, Column(grid, "col_Message").ToArray())
+                                                   Assert.Equal(New String() {"100% Completed"}, ListedIn(grid, "col_Message").ToArray())
                                                End Sub)
     End Sub
 
@@ -349,13 +349,13 @@ Public Class ScreensOfPiece8Tests
         Tab(ucTemp, "Account View Screen", Sub()
                                                Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GCAccListing")
                                                Dim accounts As DataTable = CType(grid.DataSource, DataTable)
-                                               Assert.Equal(New String() {"AV8001", "AV8002"}, Column(grid, "tagID").Where(Function(t) t.StartsWith("AV8")).ToArray())
+                                               Assert.Equal(New String() {"AV8001", "AV8002"}, ListedIn(grid, "tagID").Where(Function(t) t.StartsWith("AV8")).ToArray())
                                                Dim first As DataRow = accounts.Rows.Cast(Of DataRow).First(Function(r) Convert.ToString(r("tagID")) = "AV8001")
                                                Assert.Equal(2, first.GetChildRows("BoAAAPositionMstHst").Length)
                                                Assert.Equal("Ahmad", Convert.ToString(first.GetChildRows("Client").Single()("Firstname")))
                                                Find(Of Control)(ucTemp, "CmbProductType").Text = "BOND"
                                                Press(ucTemp, "BtnSearch")
-                                               Assert.Equal(New String() {"AV8002"}, Column(grid, "tagID").ToArray())
+                                               Assert.Equal(New String() {"AV8002"}, ListedIn(grid, "tagID").ToArray())
                                            End Sub)
     End Sub
 
@@ -393,24 +393,24 @@ Public Class ScreensOfPiece8Tests
                                                   ' A stored group lists its stored link ticked (GL01 - ASSETA01 in RPTGRP01).
                                                   Find(Of BaseEdit)(ucTemp, "cmbFinGrp3").EditValue = "RPTGRP01"
                                                   Dim stored As GridControl = Find(Of GridControl)(ucTemp, "gcGLAssetFinGrp")
-                                                  Assert.Equal("True", Column(stored, "ASSETA01 - Investments")(Column(stored, "qGLCode").IndexOf("GL01")))
+                                                  Assert.Equal("True", ListedIn(stored, "ASSETA01 - Investments")(ListedIn(stored, "qGLCode").IndexOf("GL01")))
                                                   ' Group and GL category 6: only the 6xxxxx codes, none linked to the new group yet
                                                   ' (610000 - 001 is linked only in group P8OTHER).
                                                   Find(Of BaseEdit)(ucTemp, "cmbFinGrp3").EditValue = group
                                                   Find(Of BaseEdit)(ucTemp, "cmbGLCode").EditValue = "6"
                                                   Dim grid As GridControl = Find(Of GridControl)(ucTemp, "gcGLAssetFinGrp")
-                                                  Dim codes As List(Of String) = Column(grid, "qGLCode")
+                                                  Dim codes As List(Of String) = ListedIn(grid, "qGLCode")
                                                   Assert.Contains("610000", codes)
                                                   Assert.DoesNotContain("220000", codes)
                                                   Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                  Assert.Equal("False", Column(grid, "001 - Equity")(codes.IndexOf("610000")))
+                                                  Assert.Equal("False", ListedIn(grid, "001 - Equity")(codes.IndexOf("610000")))
                                                   view.SetRowCellValue(codes.IndexOf("610000"), "001 - Equity", True)
                                                   view.SetRowCellValue(codes.IndexOf("611000"), "000 - General", True)
                                                   Click(ucTemp, "btnSaveAssetFinGrp")
                                                   Assert.Contains("Changes saved successfully.", Messages)
-                                                  codes = Column(grid, "qGLCode")
-                                                  Assert.Equal("True", Column(grid, "001 - Equity")(codes.IndexOf("610000")))
-                                                  Assert.Equal("True", Column(grid, "000 - General")(codes.IndexOf("611000")))
+                                                  codes = ListedIn(grid, "qGLCode")
+                                                  Assert.Equal("True", ListedIn(grid, "001 - Equity")(codes.IndexOf("610000")))
+                                                  Assert.Equal("True", ListedIn(grid, "000 - General")(codes.IndexOf("611000")))
                                               End Sub)
         Dim saved As String() = StoreRows("BoAAAGLAssetFinGrpSdf").Where(Function(r) Convert.ToString(r("qRptGrp3ID")) = group).Select(Function(r) Convert.ToString(r("qGLCode")) & "/" & Convert.ToString(r("qAssetAccType"))).OrderBy(Function(k) k).ToArray()
         Assert.Equal(New String() {"610000/001", "611000/000"}, saved)
@@ -452,13 +452,13 @@ Public Class ScreensOfPiece8Tests
                                                         Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "P8P2P"
                                                         Press(ucTemp, "btnSearch")
                                                         Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridMst")
-                                                        Assert.Equal(New String() {"P8M001", "P8M002"}, Column(grid, "qMasterID").ToArray())
-                                                        Assert.Equal("82", Column(grid, "NetCalcProfitEdit")(0))
+                                                        Assert.Equal(New String() {"P8M001", "P8M002"}, ListedIn(grid, "qMasterID").ToArray())
+                                                        Assert.Equal("82", ListedIn(grid, "NetCalcProfitEdit")(0))
                                                         ' A new gross profit of 200 at a service fee rate of 0.18 gives net 164 and fee 36.
                                                         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                         view.SetRowCellValue(0, "GrossCalcProfitEdit", 200.0)
-                                                        Assert.Equal("164", Column(grid, "NetCalcProfitEdit")(0))
-                                                        Assert.Equal("36", Column(grid, "CalcServiceFeeEdit")(0))
+                                                        Assert.Equal("164", ListedIn(grid, "NetCalcProfitEdit")(0))
+                                                        Assert.Equal("36", ListedIn(grid, "CalcServiceFeeEdit")(0))
                                                         ' Nothing ticked: nothing is processed.
                                                         Answers.Enqueue(DialogResult.Yes)
                                                         Press(ucTemp, "btnProcessBI")
@@ -536,7 +536,7 @@ Public Class ScreensOfPiece8Tests
                             Dim ofDay As String() = Nothing
                             WhenShown(Of FormSPPIPassFailReport)(Sub(report)
                                                                      Dim grid As GridControl = Find(Of GridControl)(report, "GridData")
-                                                                     ofDay = Column(grid, "qStockCode").Where(Function(c) c.StartsWith("P8BND")).OrderBy(Function(c) c).ToArray()
+                                                                     ofDay = ListedIn(grid, "qStockCode").Where(Function(c) c.StartsWith("P8BND")).OrderBy(Function(c) c).ToArray()
                                                                      Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                                      failed = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qStockCode"))).Where(Function(c) c.StartsWith("P8BND")).ToArray()
                                                                  End Sub)
@@ -569,7 +569,7 @@ Public Class ScreensOfPiece8Tests
                                               Answers.Enqueue(DialogResult.OK)
                                               Press(ucTemp, "btnSave")
                                               Assert.Contains("Fund Switch Created", Messages)
-                                              Dim listed As List(Of String) = Column(Find(Of GridControl)(ucTemp, "GridControlFundSwitch"), "qFundCode")
+                                              Dim listed As List(Of String) = ListedIn(Find(Of GridControl)(ucTemp, "GridControlFundSwitch"), "qFundCode")
                                               Assert.Equal(2, listed.Where(Function(f) f = fund).Count())
                                           End Sub)
         Dim legs As DataRow() = StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) = fund).OrderBy(Function(r) Convert.ToString(r("qTrnCode"))).ToArray()
@@ -635,13 +635,13 @@ Public Class ScreensOfPiece8Tests
                                                            Find(Of BaseEdit)(ucTemp, "cmbStockCode").EditValue = "P8MPB"
                                                            Press(ucTemp, "btnSearch")
                                                            Dim before As GridControl = Find(Of GridControl)(ucTemp, "gcHolBefore")
-                                                           Assert.Equal(New String() {"P8MP01", "P8MP02"}, Column(before, "qMasterID").ToArray())
+                                                           Assert.Equal(New String() {"P8MP01", "P8MP02"}, ListedIn(before, "qMasterID").ToArray())
                                                            ' Value change of +100 units on the first parcel.
                                                            CType(before.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Select", True)
                                                            Find(Of BaseEdit)(ucTemp, "txtUnit").EditValue = "100"
                                                            Dim after As GridControl = Find(Of GridControl)(ucTemp, "gcHolAfter")
-                                                           Assert.Equal(New String() {"P8MP01"}, Column(after, "qMasterID").ToArray())
-                                                           Assert.Equal(1100D, CDec(Column(after, "UnitFaceValue")(0)))
+                                                           Assert.Equal(New String() {"P8MP01"}, ListedIn(after, "qMasterID").ToArray())
+                                                           Assert.Equal(1100D, CDec(ListedIn(after, "UnitFaceValue")(0)))
                                                            ' Saving needs a counterparty.
                                                            Answers.Enqueue(DialogResult.Yes)
                                                            Press(ucTemp, "btnSave")
@@ -662,21 +662,21 @@ Public Class ScreensOfPiece8Tests
                             Find(Of ComboBoxEdit)(frmTemp, "cmbProcessTypeID").EditValue = "EOM"
                             Dim selected As GridControl = Find(Of GridControl)(frmTemp, "gcScriptListSelected")
                             Dim scripts As GridControl = Find(Of GridControl)(frmTemp, "gcScriptList")
-                            Assert.Equal(New String() {"P8EOM1", "P8EOM2"}, Column(selected, "qScriptID").ToArray())
-                            Assert.Equal(New String() {"P8EOM3"}, Column(scripts, "qScriptID").ToArray())
+                            Assert.Equal(New String() {"P8EOM1", "P8EOM2"}, ListedIn(selected, "qScriptID").ToArray())
+                            Assert.Equal(New String() {"P8EOM3"}, ListedIn(scripts, "qScriptID").ToArray())
                             ' Adding is locked until Ctrl+S is pressed on the process type.
                             Press(frmTemp, "btnAdd")
-                            Assert.Equal(2, Column(selected, "qScriptID").Count)
+                            Assert.Equal(2, ListedIn(selected, "qScriptID").Count)
                             Dim ctrlS As New KeyEventArgs(Keys.Control Or Keys.S)
                             GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of ComboBoxEdit)(frmTemp, "cmbProcessTypeID"), New Object() {ctrlS})
                             Press(frmTemp, "btnAdd")
-                            Assert.Equal(New String() {"P8EOM1", "P8EOM2", "P8EOM3"}, Column(selected, "qScriptID").ToArray())
+                            Assert.Equal(New String() {"P8EOM1", "P8EOM2", "P8EOM3"}, ListedIn(selected, "qScriptID").ToArray())
                             Assert.Empty(CType(scripts.DataSource, DataTable).DefaultView.Cast(Of DataRowView)())
                             ' Removing the first script renumbers the others from 1.
                             CType(selected.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
                             Press(frmTemp, "btnRemove")
-                            Assert.Equal(New String() {"P8EOM2", "P8EOM3"}, Column(selected, "qScriptID").ToArray())
-                            Assert.Equal(New String() {"1", "2"}, Column(selected, "Sequence").ToArray())
+                            Assert.Equal(New String() {"P8EOM2", "P8EOM3"}, ListedIn(selected, "qScriptID").ToArray())
+                            Assert.Equal(New String() {"1", "2"}, ListedIn(selected, "Sequence").ToArray())
                             Press(frmTemp, "btnSave")
                             Assert.Contains("Record Saved", Messages)
                         End Sub)
@@ -716,14 +716,14 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRAGAgentPayment
         Tab(ucTemp, "Agent Payment", Sub()
                                           Dim grid As GridControl = Find(Of GridControl)(ucTemp, "gcAgentCommSum")
-                                          Assert.Equal(New String() {"AGT01", "AGT01", "AGT02"}, Column(grid, "qAgentCode").ToArray())
+                                          Assert.Equal(New String() {"AGT01", "AGT01", "AGT02"}, ListedIn(grid, "qAgentCode").ToArray())
                                           ' Only the payment marked to pay before comes ticked.
-                                          Assert.Equal(New String() {"True", "False", "False"}, Column(grid, "Select").ToArray())
+                                          Assert.Equal(New String() {"True", "False", "False"}, ListedIn(grid, "Select").ToArray())
                                           Find(Of RadioGroup)(ucTemp, "rdgBusinessType").SelectedIndex = 2
-                                          Assert.Equal(New String() {"AGT02"}, Column(CType(Find(Of GridControl)(ucTemp, "gcAgentCommSum"), GridControl), "qAgentCode").ToArray())
+                                          Assert.Equal(New String() {"AGT02"}, ListedIn(CType(Find(Of GridControl)(ucTemp, "gcAgentCommSum"), GridControl), "qAgentCode").ToArray())
                                           Find(Of RadioGroup)(ucTemp, "rdgBusinessType").SelectedIndex = 0
                                           Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "CmbAgentCode").SetMyValue("AGT01")
-                                          Assert.Equal(New String() {"Upfront Commission", "Trailer Fee"}, Column(grid, "CommType").ToArray())
+                                          Assert.Equal(New String() {"Upfront Commission", "Trailer Fee"}, ListedIn(grid, "CommType").ToArray())
                                       End Sub)
     End Sub
 
@@ -735,8 +735,8 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRSPFAllocation
         Tab(ucTemp, "Pool Fund Allocation", Sub()
                                                  Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridTrade")
-                                                 Assert.Equal(New String() {"P8STK1", "P8STK2"}, Column(grid, "qStockCode").ToArray())
-                                                 Assert.Equal(New String() {"Allocated", "Pending"}, Column(grid, "AlloStatus").ToArray())
+                                                 Assert.Equal(New String() {"P8STK1", "P8STK2"}, ListedIn(grid, "qStockCode").ToArray())
+                                                 Assert.Equal(New String() {"Allocated", "Pending"}, ListedIn(grid, "AlloStatus").ToArray())
                                                  Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                  Dim action As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit = grid.RepositoryItems.OfType(Of DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)().First()
                                                  Dim raise As MethodInfo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -744,13 +744,13 @@ Public Class ScreensOfPiece8Tests
                                                  view.FocusedRowHandle = 0
                                                  Answers.Enqueue(DialogResult.No)
                                                  raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
-                                                 Assert.Equal("Allocated", Column(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus")(0))
+                                                 Assert.Equal("Allocated", ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus")(0))
                                                  ' Answered Yes, it is taken back and the list reloads.
                                                  view.FocusedRowHandle = 0
                                                  Answers.Enqueue(DialogResult.Yes)
                                                  raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
                                                  Assert.Contains("All allocation of this row has been deleted.", Messages)
-                                                 Assert.Equal(New String() {"Pending", "Pending"}, Column(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus").ToArray())
+                                                 Assert.Equal(New String() {"Pending", "Pending"}, ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus").ToArray())
                                              End Sub)
     End Sub
 
@@ -800,14 +800,6 @@ Public Class ScreensOfPiece8Tests
         Dim args As New KeyPressEventArgs(key)
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {args})
         Return args.Handled
-    End Function
-
-    ''' <summary>The values of one column of the rows the grid shows.</summary>
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
-        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
-        Assert.NotNull(table)
-        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
     End Function
 
     ''' <summary>The server stand-in's rows of a table.</summary>

@@ -216,9 +216,12 @@ Public Module UiDriver
         GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0)})
     End Sub
 
-    ''' <summary>The values of that column in the rows the grid lists (deleted rows left out).</summary>
+    ''' <summary>The values of that column in the rows the grid lists (deleted rows left out), from a table or a view.</summary>
     Public Function ListedIn(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
+        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
+        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
+        Assert.NotNull(table)
+        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
     End Function
 
     ''' <summary>Loads a look-up's list with its button (Ellipsis unless told) and picks the value.</summary>
