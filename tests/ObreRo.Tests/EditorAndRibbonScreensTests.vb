@@ -133,11 +133,4 @@ Public Class EditorAndRibbonScreensTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>The wizard's command button that shows the given text.</summary>
-    Private Shared Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button
-        Dim found As Button = AllControls(wizard).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text = text)
-        Assert.True(found IsNot Nothing, "no button " & text & " on page " & wizard.SelectedPage.Name)
-        Return found
-    End Function
-
 End Class

@@ -13,7 +13,7 @@ Public Class ScreensOfPiece3BondTests
         SignIn()
         Dim oUc As New UcRBBondTransaction
         oUc.set_Flag(False)
-        Tab(oUc, "Bond Deal Entry", Sub()
+        OpenTabCheckingLoad(oUc, "Bond Deal Entry", Sub()
                                         Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(oUc, "CmbBndTranMode")
                                         Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
                                         Assert.False(Find(Of TextEdit)(oUc, "TxtDealerName").Enabled)
@@ -29,7 +29,7 @@ Public Class ScreensOfPiece3BondTests
         SignIn()
         Dim UC As New UcRBBondTransaction
         UC.set_Flag(True)
-        Tab(UC, "Bond Transaction Screen", Sub()
+        OpenTabCheckingLoad(UC, "Bond Transaction Screen", Sub()
                                                Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
                                                Assert.True(Find(Of TextEdit)(UC, "TxtDealerName").Enabled)
@@ -45,7 +45,7 @@ Public Class ScreensOfPiece3BondTests
         SignIn()
         Dim oUc As New UcRBBondTransactionRetailnWS
         oUc.Flag = False
-        Tab(oUc, "Bond WholeSale Deal Entry", Sub()
+        OpenTabCheckingLoad(oUc, "Bond WholeSale Deal Entry", Sub()
                                                   Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(oUc, "CmbBndTranMode")
                                                   Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
                                                   Assert.True(Find(Of DateEdit)(oUc, "dtpAccDate").Enabled)
@@ -59,7 +59,7 @@ Public Class ScreensOfPiece3BondTests
         SignIn()
         Dim UC As New UcRBBondTransactionRetailnWS
         UC.Flag = True
-        Tab(UC, "Bond Transaction WholeSale Screen", Sub()
+        OpenTabCheckingLoad(UC, "Bond Transaction WholeSale Screen", Sub()
                                                          Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                          Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
                                                          Assert.False(Find(Of DateEdit)(UC, "dtpAccDate").Enabled)
@@ -78,7 +78,7 @@ Public Class ScreensOfPiece3BondTests
         Dim oUC As New UcRPFOBatchUpload
         Dim before As String() = AppServer.Store.Table("FoEqtPositionTrn").Select().Select(Function(r) Convert.ToString(r("qStkTrnID"))).ToArray()
         Dim listed As List(Of String) = Nothing, totals As List(Of String) = Nothing, done As String = Nothing
-        Tab(oUC, "FO Batch Upload", Sub()
+        OpenTabCheckingLoad(oUC, "FO Batch Upload", Sub()
                                         Press(oUC, "BtnRefresh")
                                         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "GridControl1").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                         Dim sources As List(Of String) = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qSourceID"))).ToList()
@@ -194,50 +194,5 @@ Public Class ScreensOfPiece3BondTests
                                   End Sub)
         Assert.Equal({"SecurityType", "SecurityType"}, trail)
         Assert.Equal({MYLanguage.Str_DuplicateFunctionOnlyEQTBndCshDev}, Messages.ToArray())
-    End Sub
-
-    ' ---- Helpers ----
-
-    ''' <summary>The wizard's command button that shows the given text.</summary>
-    Private Shared Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button
-        Dim found As Button = AllControls(wizard).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text = text)
-        Assert.True(found IsNot Nothing, "no button " & text & " on page " & wizard.SelectedPage.Name & " (messages: " & String.Join(" | ", Messages) & ")")
-        Return found
-    End Function
-
-    ''' <summary>Opens the screen in a tab as its ribbon handler does; message boxes the screen shows while it
-    ''' loads (before the tab host is shown) are closed and recorded too.</summary>
-    Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
-        Dim loading As Boolean = True
-        Dim closer As New Timer With {.Interval = 100}
-        Dim early As New List(Of String)
-        AddHandler closer.Tick, Sub()
-                                    If Not loading Then Return
-                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        If open.GetType().Name.Contains("MessageBox") Then
-                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
-                                            open.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Dim failure As Exception = Nothing
-        Try
-            OpenTab(screen, title, Sub()
-                                       loading = False
-                                       Try
-                                           Assert.Empty(early)
-                                           stepOnScreen()
-                                       Catch ex As Exception
-                                           ' A failed step closes the tab host, then fails the test.
-                                           failure = ex
-                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
-                                       End Try
-                                   End Sub)
-        Finally
-            closer.Stop()
-        End Try
-        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
     End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub HolidayCalendarShowsTheCountryAndStateHolidays()
         SignIn()
         Dim oUC As New UCHoliday
-        Tab(oUC, "Holiday", Sub()
+        OpenTabCheckingLoad(oUC, "Holiday", Sub()
                                 ' Deleting a year's holidays with no country or state chosen is refused.
                                 Press(oUC, "btnDeleteHoli")
                                 Assert.Contains("Please select a valid Year, Country, and State.", Messages)
@@ -36,7 +36,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub GeneralSdfWizardShowsTheSettingTreeByParent()
         SignIn()
         Dim oUC As New UC_SDF
-        Tab(oUC, "General SDF Wizard", Sub()
+        OpenTabCheckingLoad(oUC, "General SDF Wizard", Sub()
                                            Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
                                            Assert.Equal(New String() {"General Setting", "Equity Setting"}, tree.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
                                            Dim general As TreeNode = tree.Nodes(0)
@@ -52,7 +52,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub RoleManagementListsRolesAndKeepsOneWhoseDeleteIsNotConfirmed()
         SignIn()
         Dim oUC As New UCRoleList
-        Tab(oUC, "Role Management", Sub()
+        OpenTabCheckingLoad(oUC, "Role Management", Sub()
                                         Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
                                         Assert.Contains("ADMIN", ListedIn(grid._Grid, "qRoleID"))
                                         Assert.Contains("AUDIT", ListedIn(grid._Grid, "qRoleID"))
@@ -71,7 +71,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub UserManagementDeletesAUserWithItsRoles()
         SignIn()
         Dim oUC As New UCUserList
-        Tab(oUC, "User Management", Sub()
+        OpenTabCheckingLoad(oUC, "User Management", Sub()
                                         Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
                                         Assert.Contains("admin", ListedIn(grid._Grid, "U_ID"))
                                         grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "U_ID").IndexOf("leaver01")
@@ -89,7 +89,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub CdsBrokerListAddsALinkButNotAnEmptyOrADuplicateOne()
         SignIn()
         Dim oUC As New UCCDSBrokerList
-        Tab(oUC, "CDS Broker", Sub()
+        OpenTabCheckingLoad(oUC, "CDS Broker", Sub()
                                    Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
                                    Assert.Contains("CDSACC01", ListedIn(grid._Grid, "qCDSAcc"))
                                    Assert.Contains("CDSACC02", ListedIn(grid._Grid, "qCDSAcc"))
@@ -151,7 +151,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub PortfolioFundListListsTheFundsAndRefusesToDeleteOne()
         SignIn()
         Dim oUC As New UCFundList
-        Tab(oUC, "Portfolio Fund SDF", Sub()
+        OpenTabCheckingLoad(oUC, "Portfolio Fund SDF", Sub()
                                            Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
                                            Assert.Contains("FUND01", ListedIn(grid._Grid, "qFundCode"))
                                            Assert.Contains("FUND02", ListedIn(grid._Grid, "qFundCode"))
@@ -174,7 +174,7 @@ Public Class ScreensOfPiece3Tests
             bmp.Save(logo, System.Drawing.Imaging.ImageFormat.Png)
         End Using
         Dim oUC As New UCCompanyList
-        Tab(oUC, "Company", Sub()
+        OpenTabCheckingLoad(oUC, "Company", Sub()
                                 Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
                                 Assert.Contains("FDR", ListedIn(grid._Grid, "qCompanyID"))
                                 Dim refusedOn As String = Nothing, finishedOn As String = Nothing
@@ -216,7 +216,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub BondImpairmentListsTheFundsHoldingAndImpairsItAtAPrice()
         SignIn()
         Dim oUC As New UCRBBondImpairment
-        Tab(oUC, "Bond Impairment Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Bond Impairment Screen", Sub()
                                                Dim bizDate As Date = Find(Of DateEdit)(oUC, "dtpImpairDate").DateTime
                                                Find(Of LookUpEdit)(oUC, "cmbFundCode").EditValue = "FUND04"
                                                Press(oUC, "btnEnquiry")
@@ -252,7 +252,7 @@ Public Class ScreensOfPiece3Tests
         SignIn()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "accmov-" & DateTime.Now.Ticks & ".xls")
         Dim oUC As New UcRPAccountMov
-        Tab(oUC, "Account Movement", Sub()
+        OpenTabCheckingLoad(oUC, "Account Movement", Sub()
                                          ' No fund chosen: refused.
                                          Press(oUC, "btnView")
                                          Assert.Equal({MYLanguage.Str_SelectFund}, Messages.ToArray())
@@ -400,7 +400,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub DerivativeDealEntryRecomputesOnPriceAndFeesAndClears()
         SignIn()
         Dim oUC As New UcRPDEVDealEntryScr
-        Tab(oUC, "Derivative Deal Entry Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Derivative Deal Entry Screen", Sub()
                                                      Pick(oUC, "cmbFundCode", "FUND01")
                                                      Pick(oUC, "cmbBrokerCode", "BRK01")
                                                      Find(Of RadioGroup)(oUC, "RadioCFTrnCode").EditValue = "DO"
@@ -534,7 +534,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub TransactionProcessRunsOnlyTheUploadsTicked()
         SignIn()
         Dim oUC As New UcRPTranProcess
-        Tab(oUC, "Transaction Processing", Sub()
+        OpenTabCheckingLoad(oUC, "Transaction Processing", Sub()
                                                Find(Of ComboBoxEdit)(oUC, "CmbIntExt").SelectedIndex = 0
                                                Dim grid As GridControl = Find(Of GridControl)(oUC, "GridTranInt")
                                                Dim uploads As DataTable = CType(grid.DataSource, DataTable)
@@ -581,7 +581,7 @@ Public Class ScreensOfPiece3Tests
     Public Sub AdHocGenerationGeneratesBondMaturityOnceItsFieldsAreFilled()
         SignIn()
         Dim oUC As New UcRPAd_HocGeneration
-        Tab(oUC, "Ad Hoc Generation", Sub()
+        OpenTabCheckingLoad(oUC, "Ad Hoc Generation", Sub()
                                           Find(Of ComboBoxEdit)(oUC, "cboGenerateType").SelectedIndex = 1
                                           ' No cycle, fund or bond chosen: refused without a run.
                                           Press(oUC, "btnGenerate")
@@ -600,42 +600,6 @@ Public Class ScreensOfPiece3Tests
 
     ' ---- Helpers ----
 
-    ''' <summary>Opens the screen in a tab as its ribbon handler does; message boxes the screen shows while it
-    ''' loads (before the tab host is shown) are closed and recorded too.</summary>
-    Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
-        Dim loading As Boolean = True
-        Dim closer As New Timer With {.Interval = 100}
-        Dim early As New List(Of String)
-        AddHandler closer.Tick, Sub()
-                                    If Not loading Then Return
-                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        If open.GetType().Name.Contains("MessageBox") Then
-                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
-                                            open.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Dim failure As Exception = Nothing
-        Try
-            OpenTab(screen, title, Sub()
-                                       loading = False
-                                       Try
-                                           Assert.Empty(early)
-                                           stepOnScreen()
-                                       Catch ex As Exception
-                                           ' A failed step closes the tab host, then fails the test.
-                                           failure = ex
-                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
-                                       End Try
-                                   End Sub)
-        Finally
-            closer.Stop()
-        End Try
-        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
-    End Sub
-
     ''' <summary>Opens a look-up's list with its own button (which loads it) and picks the value.</summary>
     Private Shared Sub Pick(ByVal root As Control, ByVal name As String, ByVal value As Object)
         Dim combo As LookUpEdit = Find(Of LookUpEdit)(root, name)
@@ -645,13 +609,6 @@ Public Class ScreensOfPiece3Tests
         combo.EditValue = value
         Assert.Equal(value, combo.EditValue)
     End Sub
-
-    ''' <summary>The wizard's command button that shows the given text.</summary>
-    Private Shared Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button
-        Dim found As Button = AllControls(wizard).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text = text)
-        Assert.True(found IsNot Nothing, "no button " & text & " on page " & wizard.SelectedPage.Name & " (messages: " & String.Join(" | ", Messages) & ")")
-        Return found
-    End Function
 
     ''' <summary>Types text into a look-up's box and presses Enter (text not in its list is offered to the screen).</summary>
     Private Shared Sub TypeInto(ByVal combo As LookUpEdit, ByVal text As String)

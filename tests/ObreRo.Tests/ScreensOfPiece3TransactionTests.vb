@@ -11,7 +11,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub ContractNoteListsTheCounterpartysDealsOfTheDayAndSavesTheNoteKeyedIn()
         SignIn()
         Dim oUC As New UcRPEQTContractNoteScr
-        Tab(oUC, "Contract Note", Sub()
+        OpenTabCheckingLoad(oUC, "Contract Note", Sub()
                                       Dim grid As GridControl = Find(Of GridControl)(oUC, "GridTran")
                                       Find(Of DateEdit)(oUC, "DtTradedate").DateTime = #11/3/2026#
                                       ' No counterparty chosen: nothing is listed.
@@ -37,7 +37,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub FreezingBonusUnitsFreezesTheWholeHoldingAndRefusesToUnfreezeWhatIsNotFrozen()
         SignIn()
         Dim oUC As New UcRPFreezeBonusUnitTrn
-        Tab(oUC, "Freezing Bonus Unit Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Freezing Bonus Unit Screen", Sub()
                                                    Dim grid As GridControl = Find(Of GridControl)(oUC, "GridFreeze")
                                                    TypeInto(Find(Of LookUpEdit)(oUC, "CmbFreezeStock"), "5347")
                                                    Assert.Equal(New String() {"FRZM0001", "FRZM0002"}, ListedIn(grid, "qMasterID").ToArray())
@@ -74,7 +74,7 @@ Public Class ScreensOfPiece3TransactionTests
         Dim eodDone As DataRow = StoreRows("_Setting").First(Function(r) Convert.ToString(r("S_Name")) = "EODCompleted_OP_UW")
         Dim eodBefore As Object = eodDone("S_Value")
         Try
-            Tab(oUC, "Transaction Reversal Screen", Sub()
+            OpenTabCheckingLoad(oUC, "Transaction Reversal Screen", Sub()
                                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcTranList")
                                                         Find(Of DateEdit)(oUC, "dtpTranDate").DateTime = #12/1/2026#
                                                         Pick(oUC, "cmbFundCode", "FUND04")
@@ -113,7 +113,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub CashReservationRefusesADatePastAndSavesAndListsTheReservation()
         SignIn()
         Dim oUC As New UCRPCashReservation
-        Tab(oUC, "Cash Reservation", Sub()
+        OpenTabCheckingLoad(oUC, "Cash Reservation", Sub()
                                          Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
                                          Pick(oUC, "cmbFundCode", "FUND02")
                                          Pick(oUC, "cmbSettCur", "MYR")
@@ -149,7 +149,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub GenerateCorporateEventListsTheDaysEventsGeneratesTheOneSelectedAndDeletesAnother()
         SignIn()
         Dim oUC As New UcRPExeCorpEvt
-        Tab(oUC, "Generate Corp. Event", Sub()
+        OpenTabCheckingLoad(oUC, "Generate Corp. Event", Sub()
                                              Dim grid As GridControl = Find(Of GridControl)(oUC, "GridControlExeCorpEvt")
                                              Find(Of DateEdit)(oUC, "dtExDate").DateTime = #11/5/2026#
                                              Press(oUC, "btnCorpRefresh")
@@ -183,7 +183,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub CashAdjustmentListsTheFundsPlacementsAndChangesTheRateOfTheOneSelected()
         SignIn()
         Dim oUC As New UCRPCashAdjustment
-        Tab(oUC, "Cash Adjustment", Sub()
+        OpenTabCheckingLoad(oUC, "Cash Adjustment", Sub()
                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "GCTrn")
                                         Pick(oUC, "cmbFundCode", "FUND03")
                                         Find(Of DateEdit)(oUC, "dtTradeDate").DateTime = #11/16/2026#
@@ -219,7 +219,7 @@ Public Class ScreensOfPiece3TransactionTests
         Dim description As String = "H19C audit fee " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Try
             eodDone("S_Value") = "True"
-            Tab(oUC, "Manual Journal Entry Screen", Sub()
+            OpenTabCheckingLoad(oUC, "Manual Journal Entry Screen", Sub()
                                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcLedger")
                                                         Press(oUC, "btnSingleEntry")
                                                         ListAndPick(oUC, "CmbFundCode", "FUND01")
@@ -271,7 +271,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub RepoUpliftmentListsUnmaturedPlacementsAndUpliftsTheOneTickedAtTheRateEntered()
         SignIn()
         Dim oUC As New UCRPRepoUpliftmentScr
-        Tab(oUC, "Repo Upliftment", Sub()
+        OpenTabCheckingLoad(oUC, "Repo Upliftment", Sub()
                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcMMUpliftTrn")
                                         Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
                                         ' Repos are listed first; deposits when Fixed Deposit is chosen.
@@ -307,7 +307,7 @@ Public Class ScreensOfPiece3TransactionTests
         SignIn()
         Dim oUC As New UcRPCorpEvtDeclaration
         Dim remark As String = "H19C dividend " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Tab(oUC, "Corporate Event Declaration Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Corporate Event Declaration Screen", Sub()
                                                            Find(Of CheckEdit)(oUC, "ChkNewEvt").Checked = True
                                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbStock").SetMyValue("1155")
                                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbTranCode").SetMyValue("DV")
@@ -347,7 +347,7 @@ Public Class ScreensOfPiece3TransactionTests
         Dim eodBefore As Object = eodDone("S_Value")
         Try
             eodDone("S_Value") = "True"
-            Tab(oUC, "Simple Settlement Screen", Sub()
+            OpenTabCheckingLoad(oUC, "Simple Settlement Screen", Sub()
                                                      Dim grid As GridControl = Find(Of GridControl)(oUC, "gcUnsettleTran")
                                                      Pick(oUC, "CmbProductType", "EQT")
                                                      Press(oUC, "btnListTran")
@@ -399,7 +399,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub EquityDealEntryRefusesADealMissingItsFieldsAndStagesAPurchaseForUpload()
         SignIn()
         Dim oUC As New UcRPEQTDealEntryScr
-        Tab(oUC, "Equity Deal Entry Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Equity Deal Entry Screen", Sub()
                                                  Dim deals As DataTable = CType(Find(Of GridControl)(oUC, "GridMst").DataSource, DataTable)
                                                  ' Entry by hand; nothing chosen yet: the deal is not staged.
                                                  Press(oUC, "BtnEntry")
@@ -430,7 +430,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub RollTransactionAsksBeforeRollingARangeLongerThanTheThresholdAndStopsWhenCancelled()
         SignIn()
         Dim oUc As New UcRPRollTransaction
-        Tab(oUc, "Roll Transaction Screen", Sub()
+        OpenTabCheckingLoad(oUc, "Roll Transaction Screen", Sub()
                                                 Find(Of DateEdit)(oUc, "dtpEndDate").DateTime = #12/10/2026#
                                                 Find(Of DateEdit)(oUc, "dtpStartdate").DateTime = #10/1/2026#
                                                 Answers.Enqueue(DialogResult.Cancel)
@@ -439,40 +439,6 @@ Public Class ScreensOfPiece3TransactionTests
                                                 ' Cancelled: nothing else is run or shown.
                                                 Assert.Single(Messages)
                                             End Sub)
-    End Sub
-
-    Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
-        Dim loading As Boolean = True
-        Dim closer As New Timer With {.Interval = 100}
-        Dim early As New List(Of String)
-        AddHandler closer.Tick, Sub()
-                                    If Not loading Then Return
-                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        If open.GetType().Name.Contains("MessageBox") Then
-                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
-                                            open.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Dim failure As Exception = Nothing
-        Try
-            OpenTab(screen, title, Sub()
-                                       loading = False
-                                       Try
-                                           Assert.Empty(early)
-                                           stepOnScreen()
-                                       Catch ex As Exception
-                                           ' A failed step closes the tab host, then fails the test.
-                                           failure = ex
-                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
-                                       End Try
-                                   End Sub)
-        Finally
-            closer.Stop()
-        End Try
-        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
     End Sub
 
     ''' <summary>Opens a look-up's list with its own button (which loads it) and picks the value.</summary>

@@ -79,6 +79,49 @@ Public Module UiDriver
         End Try
     End Sub
 
+    ''' <summary>OpenTab; message boxes the screen shows while it loads (before the tab host is shown) are
+    ''' closed and recorded too, and fail the step.</summary>
+    Public Sub OpenTabCheckingLoad(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
+        Dim loading As Boolean = True
+        Dim closer As New Timer With {.Interval = 100}
+        Dim early As New List(Of String)
+        AddHandler closer.Tick, Sub()
+                                    If Not loading Then Return
+                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If open.GetType().Name.Contains("MessageBox") Then
+                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
+                                            open.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Dim failure As Exception = Nothing
+        Try
+            OpenTab(screen, title, Sub()
+                                       loading = False
+                                       Try
+                                           Assert.Empty(early)
+                                           stepOnScreen()
+                                       Catch ex As Exception
+                                           ' A failed step closes the tab host, then fails the test.
+                                           failure = ex
+                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
+                                       End Try
+                                   End Sub)
+        Finally
+            closer.Stop()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
+    End Sub
+
+    ''' <summary>The wizard's command button that shows the given text.</summary>
+    Public Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button
+        Dim found As Button = AllControls(wizard).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text = text)
+        Assert.True(found IsNot Nothing, "no button " & text & " on page " & wizard.SelectedPage.Name & " (messages: " & String.Join(" | ", Messages) & ")")
+        Return found
+    End Function
+
     ''' <summary>The home tab of a closed window refreshes its dashboard from a worker every 5 minutes,
     ''' on controls gone by then: its loop is ended (the worker leaves when it next wakes).</summary>
     Public Sub StopDashboard(ByVal window As Control)
