@@ -116,15 +116,6 @@ Public Class EditorAndRibbonScreensTests
         End Try
     End Sub
 
-    Private Shared Function MenuItemOf(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
-        For Each item As ToolStripMenuItem In items.OfType(Of ToolStripMenuItem)()
-            If item.Name = name Then Return item
-            Dim found As ToolStripMenuItem = MenuItemOf(item.DropDownItems, name)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
-    End Function
-
     ''' <summary>The user middle-clicks a tab's header (its close command).</summary>
     Private Shared Sub CloseTab(ByVal tabs As DevExpress.XtraTab.XtraTabControl, ByVal index As Integer)
         Dim header As System.Drawing.Rectangle = tabs.GetTabRect(index)

@@ -46,15 +46,6 @@ Public Class MainWindowTests
         Return main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Name = itemName).Caption
     End Function
 
-    Private Shared Function MenuItemOf(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
-        For Each item As ToolStripMenuItem In items.OfType(Of ToolStripMenuItem)()
-            If item.Name = name Then Return item
-            Dim found As ToolStripMenuItem = MenuItemOf(item.DropDownItems, name)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
-    End Function
-
     <Fact>
     Public Sub TheMainWindowOpensWithTheUserTheServerAndTheHomeTab()
         Dim main = StartMainWindow()

@@ -135,6 +135,16 @@ Public Module UiDriver
         Return root.Controls.Cast(Of Control)().SelectMany(Function(c) (New Control() {c}).Concat(AllControls(c)))
     End Function
 
+    ''' <summary>The menu item of that name among the items or their drop-downs, at any depth (Nothing when none).</summary>
+    Public Function MenuItemOf(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
+        For Each item As ToolStripMenuItem In items.OfType(Of ToolStripMenuItem)()
+            If item.Name = name Then Return item
+            Dim found As ToolStripMenuItem = MenuItemOf(item.DropDownItems, name)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>Answers the next file dialog (Mono's file chooser, a window of Windows Forms itself) with that path.</summary>
     Public Sub ChooseFile(ByVal path As String)
         Dim poll As New Timer With {.Interval = 50}
