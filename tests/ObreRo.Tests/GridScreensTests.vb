@@ -139,10 +139,6 @@ Public Class GridScreensTests
 
     ' ---- helpers ----
 
-    Private Shared Function ViewOf(ByVal root As Control, ByVal gridName As String) As GridView
-        Return CType(Find(Of GridControl)(root, gridName).MainView, GridView)
-    End Function
-
     ''' <summary>The totals line the grid shows under its rows (once the pending paint is done).</summary>
     Private Shared Function FooterOf(ByVal root As Control, ByVal gridName As String) As String
         Application.DoEvents()

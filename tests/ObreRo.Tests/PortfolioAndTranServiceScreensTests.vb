@@ -53,18 +53,6 @@ Public Class PortfolioAndTranServiceScreensTests
         Assert.Equal(before.Count + 1, after.Rows.Count)
     End Sub
 
-    Private Shared Function ViewOf(ByVal root As Control, ByVal gridName As String) As GridView
-        Return CType(Find(Of GridControl)(root, gridName).MainView, GridView)
-    End Function
-
-    Private Shared Function Column(ByVal view As GridView, ByVal field As String) As List(Of String)
-        Dim values As New List(Of String)
-        For i As Integer = 0 To view.RowCount - 1
-            values.Add(CStr(view.GetRowCellValue(i, field)))
-        Next
-        Return values
-    End Function
-
     ' COMPLIANCE > Compliance Approval > Dealer Additional Limit Approval (LimitEngineService): the
     ' requests of the business date are listed; one with no remarks is kept when the user declines to
     ' save without them; an approved one gives the dealer the additional limit and leaves the list.
@@ -86,26 +74,26 @@ Public Class PortfolioAndTranServiceScreensTests
         OpenTab(UC, "Dealer Additional Limit Approval",
                 Sub()
                     Dim view As GridView = ViewOf(UC, "GridControl")
-                    before = Column(view, "qBreachID")
+                    before = ShownIn(view, "qBreachID")
                     view.FocusedRowHandle = before.IndexOf("DB" & stamp)
                     Answers.Enqueue(DialogResult.No)
                     Press(UC, "btnApprove")
                     flagWithoutRemarks = CStr(AppServer.Store.Table("_FoAAABreachAprTrn").Select("qBreachID = 'DB" & stamp & "'")(0)("ApprovalFlag"))
-                    view.FocusedRowHandle = Column(view, "qBreachID").IndexOf("DA" & stamp)
+                    view.FocusedRowHandle = ShownIn(view, "qBreachID").IndexOf("DA" & stamp)
                     Answers.Enqueue(DialogResult.Yes)
                     Press(UC, "btnApprove")
-                    after = Column(view, "qBreachID")
+                    after = ShownIn(view, "qBreachID")
 
                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtTradeDate").DateTime = New Date(2026, 1, 2)
                     Press(UC, "btnList")
-                    sampleListed = Column(view, "qBreachID")
+                    sampleListed = ShownIn(view, "qBreachID")
                     approveOnSampleDate = Find(Of Button)(UC, "btnApprove").Enabled
                     view.FocusedRowHandle = sampleListed.IndexOf("BR00000002")
                     approvedMessages = Messages.ToArray()
                     Messages.Clear()
                     Answers.Enqueue(DialogResult.Yes)
                     Press(UC, "btnReject")
-                    sampleAfter = Column(view, "qBreachID")
+                    sampleAfter = ShownIn(view, "qBreachID")
                 End Sub)
         Dim sample As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select("qBreachID = 'BR00000002'")(0)
         Dim sampleFlag As String = CStr(sample("ApprovalFlag"))
@@ -148,7 +136,7 @@ Public Class PortfolioAndTranServiceScreensTests
                     Dim stock As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "CmbStock")
                     stock.SetMyValue("5347")
                     Dim view As GridView = ViewOf(UC, "GridTran")
-                    listed = Column(view, "qStkTrnID")
+                    listed = ShownIn(view, "qStkTrnID")
                     Dim row As Integer = listed.IndexOf("STK11F0001")
                     view.SetRowCellValue(row, "BrokerageFee", 250D)
                     netProceed = CDec(view.GetRowCellValue(row, "NetProceed"))
@@ -232,7 +220,7 @@ Public Class PortfolioAndTranServiceScreensTests
                             custodian.SetMyValue("TRU01")
                             first = CType(Find(Of GridControl)(f, "GridSettLeg").DataSource, DataTable).Copy()
                             Dim view As GridView = ViewOf(f, "GridSettLeg")
-                            view.SetRowCellValue(Column(view, "qTrnCode").IndexOf("TRN01"), "SettLeg", "1")
+                            view.SetRowCellValue(ShownIn(view, "qTrnCode").IndexOf("TRN01"), "SettLeg", "1")
                             Press(f, "BtnSave")
                             custodian.SetMyValue("TRU01")
                             again = CType(Find(Of GridControl)(f, "GridSettLeg").DataSource, DataTable)
@@ -279,7 +267,7 @@ Public Class PortfolioAndTranServiceScreensTests
                             Sub(f)
                                 first = CType(f.GridControl1.DataSource, DataTable).Copy()
                                 ' the grid lists the custodians by BIC code: rows are addressed in its order
-                                Dim codes As List(Of String) = Column(f.GridViewBroker, "qCPCode")
+                                Dim codes As List(Of String) = ShownIn(f.GridViewBroker, "qCPCode")
                                 f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS1"), "PHM", True)
                                 f.GridViewBroker.SetRowCellValue(codes.IndexOf("PHMCUS2"), "PHM", False)
                                 Press(f, "BtnSave")
@@ -344,7 +332,7 @@ Public Class PortfolioAndTranServiceScreensTests
         Dim wizardStocks As List(Of String) = Nothing, cashText As String = Nothing
         OpenDialog(list, Sub()
                              Dim view As GridView = ViewOf(list, "GridData")
-                             Dim row As Integer = Column(view, "qStrategyCode").IndexOf("MODEL11")
+                             Dim row As Integer = ShownIn(view, "qStrategyCode").IndexOf("MODEL11")
                              before = CInt(view.GetRowCellValue(row, "StockCount"))
                              view.FocusedRowHandle = row
                              WhenShown(Of ObreRo.FormStrategyWizard)(
@@ -358,7 +346,7 @@ Public Class PortfolioAndTranServiceScreensTests
                                              Press(p, "BtnSave")
                                          End Sub)
                                      Press(w, "btnNew")
-                                     wizardStocks = Column(ViewOf(w, "GridStrategy"), "qStockCode")
+                                     wizardStocks = ShownIn(ViewOf(w, "GridStrategy"), "qStockCode")
                                      cashText = Find(Of LabelControl)(w, "LblCashBalance").Text
                                  End Sub)
                              PressTool(list, "ToolStripMain", "BtnEdit")

@@ -6,20 +6,8 @@ Imports ObreRo
 ' creates it, driven as a user would, and checked against what the server stand-in holds.
 Public Class ScreensOfPiece5Tests
 
-    Private Shared Function ViewOf(ByVal root As Control, ByVal gridName As String) As GridView
-        Return CType(Find(Of GridControl)(root, gridName).MainView, GridView)
-    End Function
-
-    Private Shared Function Listed(ByVal view As GridView, ByVal field As String) As List(Of String)
-        Dim values As New List(Of String)
-        For i As Integer = 0 To view.RowCount - 1
-            values.Add(CStr(view.GetRowCellValue(i, field)))
-        Next
-        Return values
-    End Function
-
     Private Shared Sub FocusRow(ByVal view As GridView, ByVal field As String, ByVal value As String)
-        view.FocusedRowHandle = Listed(view, field).IndexOf(value)
+        view.FocusedRowHandle = ShownIn(view, field).IndexOf(value)
     End Sub
 
     Private Shared Function StoreRows(ByVal table As String, ByVal column As String, ByVal value As String) As DataRow()
@@ -35,9 +23,9 @@ Public Class ScreensOfPiece5Tests
         OpenTab(UC, "Stock Creation Approval",
                 Sub()
                     Dim view As GridView = ViewOf(UC, "GridControl")
-                    Assert.Contains("NEWBND01", Listed(view, "qStockCode"))
-                    Assert.Contains("NEWEQT02", Listed(view, "qStockCode"))
-                    Assert.DoesNotContain("1155", Listed(view, "qStockCode"))
+                    Assert.Contains("NEWBND01", ShownIn(view, "qStockCode"))
+                    Assert.Contains("NEWEQT02", ShownIn(view, "qStockCode"))
+                    Assert.DoesNotContain("1155", ShownIn(view, "qStockCode"))
 
                     FocusRow(view, "qStockCode", "NEWEQT02")
                     Press(UC, "BtnApprove")
@@ -47,8 +35,8 @@ Public Class ScreensOfPiece5Tests
                     Answers.Enqueue(DialogResult.Yes)
                     Press(UC, "BtnApprove")
                     Assert.Equal("0", CStr(StoreRows("aaAAASecuritySdf", "qStockCode", "NEWBND01")(0)("Inactive")))
-                    Assert.DoesNotContain("NEWBND01", Listed(view, "qStockCode"))
-                    Assert.Contains("NEWEQT02", Listed(view, "qStockCode"))
+                    Assert.DoesNotContain("NEWBND01", ShownIn(view, "qStockCode"))
+                    Assert.Contains("NEWEQT02", ShownIn(view, "qStockCode"))
                 End Sub)
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_StockCreationApproved, Messages)
     End Sub
@@ -93,7 +81,7 @@ Public Class ScreensOfPiece5Tests
         OpenTab(UC, "Report Type",
                 Sub()
                     Dim view As GridView = ViewOf(UC, "grdRptType")
-                    Dim procs As List(Of String) = Listed(view, "qProcName")
+                    Dim procs As List(Of String) = ShownIn(view, "qProcName")
                     Assert.Contains("pRptFundHolding", procs)
                     Assert.Contains("pRptCashMovement", procs)
                     Assert.Equal("CASH", CStr(view.GetRowCellValue(procs.IndexOf("pRptCashMovement"), "Type")))
@@ -112,17 +100,17 @@ Public Class ScreensOfPiece5Tests
                 Sub()
                     Press(UC, "BtnSearch")
                     Dim view As GridView = ViewOf(UC, "GridSecLending")
-                    Dim parcels As List(Of String) = Listed(view, "ParcelID")
+                    Dim parcels As List(Of String) = ShownIn(view, "ParcelID")
                     Assert.Equal("Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "TranType")))
                     Assert.Equal("Borrowed From", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0002"), "TranType")))
 
                     AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND001", "qStockCode", "5347", "qTrnCode", "ZO")
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("")
                     Press(UC, "BtnSearch")
-                    Assert.DoesNotContain("SBLP5-0003", Listed(view, "ParcelID"))
+                    Assert.DoesNotContain("SBLP5-0003", ShownIn(view, "ParcelID"))
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("ALL")
                     Press(UC, "BtnSearch")
-                    Assert.Contains("SBLP5-0003", Listed(view, "ParcelID"))
+                    Assert.Contains("SBLP5-0003", ShownIn(view, "ParcelID"))
                 End Sub)
         Assert.Empty(Messages)
     End Sub
@@ -297,7 +285,7 @@ Public Class ScreensOfPiece5Tests
                     productType.SelectedIndex = 3
                     tradeDate.DateTime = New Date(2026, 1, 2)
                     Press(UC, "btnBrowse")
-                    Assert.Equal({"BR00000001"}, Listed(view, "qBreachID").ToArray())
+                    Assert.Equal({"BR00000001"}, ShownIn(view, "qBreachID").ToArray())
 
                     productType.SelectedIndex = 0
                     Press(UC, "btnBrowse")
@@ -325,8 +313,8 @@ Public Class ScreensOfPiece5Tests
         OpenDialog(frmNotification,
                    Sub()
                        Dim view As GridView = ViewOf(frmNotification, "GridBR")
-                       Assert.Contains("compliance@localhost", Listed(view, "Email"))
-                       Assert.DoesNotContain("dealing@localhost", Listed(view, "Email"))
+                       Assert.Contains("compliance@localhost", ShownIn(view, "Email"))
+                       Assert.DoesNotContain("dealing@localhost", ShownIn(view, "Email"))
                        Dim before As Integer = view.RowCount
                        For Each attempt As String In {"first", "again"}
                            WhenShown(Of FormLimitEmailAlert)(Sub(f)
@@ -338,7 +326,7 @@ Public Class ScreensOfPiece5Tests
                            BarButton(frmNotification, "BtnNew").PerformClick()
                        Next
                        Assert.Equal(before + 1, view.RowCount)
-                       Assert.Contains(email, Listed(view, "Email"))
+                       Assert.Contains(email, ShownIn(view, "Email"))
                    End Sub)
         Dim saved As DataRow() = StoreRows("_Limit_EmailAlertListSdf", "Email", email)
         Assert.Single(saved)
@@ -362,7 +350,7 @@ Public Class ScreensOfPiece5Tests
 
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue("BANKAC01")
                     Press(UC, "btnView")
-                    Dim ids As List(Of String) = Listed(view, "TranID")
+                    Dim ids As List(Of String) = ShownIn(view, "TranID")
                     Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
                     Assert.Equal(1200.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0002"), "CalBal")))
                 End Sub)
@@ -378,7 +366,7 @@ Public Class ScreensOfPiece5Tests
         OpenTab(UC, "RadarAudit Report",
                 Sub()
                     Dim view As GridView = ViewOf(UC, "gcBreachTran")
-                    Assert.Equal({"Single issuer limit", "Sector limit"}, Listed(view, "Attribute").ToArray())
+                    Assert.Equal({"Single issuer limit", "Sector limit"}, ShownIn(view, "Attribute").ToArray())
                     Dim fromDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtTradeDate")
                     Assert.Equal(New Date(2026, 12, 9), fromDate.DateTime.Date)
                     Assert.Equal(New Date(2026, 12, 11), Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtEndDate").DateTime.Date)
@@ -414,7 +402,7 @@ Public Class ScreensOfPiece5Tests
                     settleDate.DateTime = New Date(2026, 1, 2)
                     Press(UC, "btnLoadAll")
                     ' All funds, settling on the date chosen: FUND02's flow of the 3rd is not listed.
-                    Dim funds As List(Of String) = Listed(view, "qFundCode")
+                    Dim funds As List(Of String) = ShownIn(view, "qFundCode")
                     Assert.Contains("FUND01", funds)
                     Assert.DoesNotContain("FUND02", funds)
 
@@ -422,8 +410,8 @@ Public Class ScreensOfPiece5Tests
                     settleDate.DateTime = New Date(2026, 1, 3)
                     Press(UC, "btnLoadAll")
                     Assert.NotEqual(0, view.RowCount)
-                    Assert.Equal({"FUND02"}, Listed(view, "qFundCode").Distinct().ToArray())
-                    Assert.Contains("CSH02", Listed(view, "qCshID"))
+                    Assert.Equal({"FUND02"}, ShownIn(view, "qFundCode").Distinct().ToArray())
+                    Assert.Contains("CSH02", ShownIn(view, "qCshID"))
                 End Sub)
         Assert.Empty(Messages)
     End Sub
@@ -438,8 +426,8 @@ Public Class ScreensOfPiece5Tests
         OpenTab(UC, "Quotation Entry Screen",
                 Sub()
                     Dim view As GridView = ViewOf(UC, "GridQuotation")
-                    Assert.Contains("QUOTAT02", Listed(view, "qQuotationID"))
-                    Assert.DoesNotContain("QUOTAT01", Listed(view, "qQuotationID"))
+                    Assert.Contains("QUOTAT02", ShownIn(view, "qQuotationID"))
+                    Assert.DoesNotContain("QUOTAT01", ShownIn(view, "qQuotationID"))
                     Dim before As Integer = view.RowCount
                     WhenShown(Of FormQuotationEntryScreen)(Sub(f)
                                                                Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbStockCode").SetMyValue("5347")
@@ -454,7 +442,7 @@ Public Class ScreensOfPiece5Tests
                                                            End Sub)
                     Press(UC, "BtnNew")
                     Assert.Equal(before + 1, view.RowCount)
-                    Dim added As Integer = Listed(view, "qCPCode").IndexOf("CUST01")
+                    Dim added As Integer = ShownIn(view, "qCPCode").IndexOf("CUST01")
                     Assert.Equal("5347", CStr(view.GetRowCellValue(added, "qStockCode")))
                     Assert.Equal(3.125, CDbl(view.GetRowCellValue(added, "Price")))
                 End Sub)
@@ -476,7 +464,7 @@ Public Class ScreensOfPiece5Tests
 
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbRptName").SetMyValue("UDR_CASH_DAILY")
                     Dim view As GridView = ViewOf(UC, "grdMain")
-                    Assert.Equal({"FundCode", "AsAt"}, Listed(view, "Param").ToArray())
+                    Assert.Equal({"FundCode", "AsAt"}, ShownIn(view, "Param").ToArray())
                     Assert.Equal("DATEPICKER", CStr(view.GetRowCellValue(1, "Control")))
                     view.SetRowCellValue(1, "Caption", "Valuation date")
                     Answers.Enqueue(DialogResult.Yes)
@@ -511,7 +499,7 @@ Public Class ScreensOfPiece5Tests
                     Find(Of DevExpress.XtraEditors.MemoEdit)(UC, "MemoQuery").EditValue = query
                     Press(UC, "btnReadParam")
                     Dim view As GridView = ViewOf(UC, "grdMst")
-                    Assert.Equal({"@Fund", "@AsAt"}, Listed(view, "Param").ToArray())
+                    Assert.Equal({"@Fund", "@AsAt"}, ShownIn(view, "Param").ToArray())
                     Answers.Enqueue(DialogResult.Yes)
                     Press(UC, "btnSave")
                     Dim waited As Stopwatch = Stopwatch.StartNew()
@@ -522,7 +510,7 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal(0, view.RowCount)
 
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbProcName").SetMyValue(procName)
-                    Assert.Equal({"@Fund", "@AsAt"}, Listed(view, "Param").ToArray())
+                    Assert.Equal({"@Fund", "@AsAt"}, ShownIn(view, "Param").ToArray())
                     Assert.Equal(query, CStr(Find(Of DevExpress.XtraEditors.MemoEdit)(UC, "MemoQuery").EditValue))
                 End Sub)
         Dim saved As DataRow = StoreRows("aaAAARptUserRptProcSetting", "qProcName", procName)(0)
@@ -541,7 +529,7 @@ Public Class ScreensOfPiece5Tests
                 Sub()
                     Press(UC, "btnLoadNOCF")
                     Dim view As GridView = ViewOf(UC, "GcCashFlow")
-                    Dim funds As List(Of String) = Listed(view, "qFundCode")
+                    Dim funds As List(Of String) = ShownIn(view, "qFundCode")
                     Assert.Equal(145000.0, CDbl(view.GetRowCellValue(funds.IndexOf("FUND01"), "CashAvailable")))
                     Assert.Equal(35000.0, CDbl(view.GetRowCellValue(funds.IndexOf("FUND02"), "ClosingBankBalance")))
 
@@ -551,12 +539,12 @@ Public Class ScreensOfPiece5Tests
                     Dim placements As GridView = ViewOf(UC, "GCPlacement")
                     fi.EditValue = "BRK01"
                     Press(UC, "btnLoadPlacement")
-                    Assert.Equal({"FUND02"}, Listed(placements, "qFundCode").ToArray())
+                    Assert.Equal({"FUND02"}, ShownIn(placements, "qFundCode").ToArray())
                     Assert.Equal(20002D, CDec(placements.GetRowCellValue(0, "CalPI")))
                     Assert.Equal(219.18D, CDec(placements.GetRowCellValue(0, "CalIntDue")))
                     fi.EditValue = "CUST01"
                     Press(UC, "btnLoadPlacement")
-                    Assert.Equal({"FUND01", "FUND05", "FUND05"}, Listed(placements, "qFundCode").OrderBy(Function(t) t).ToArray())
+                    Assert.Equal({"FUND01", "FUND05", "FUND05"}, ShownIn(placements, "qFundCode").OrderBy(Function(t) t).ToArray())
                 End Sub)
         Assert.Empty(Messages)
     End Sub
@@ -583,7 +571,7 @@ Public Class ScreensOfPiece5Tests
                     placementDate.DateTime = New Date(2027, 3, 17)
                     Press(UC, "btnLoadAll")
                     Dim view As GridView = ViewOf(UC, "GridControl1")
-                    Assert.Equal({"P5PLC02", "P5PLC01"}, Listed(view, "qCshTrnID").ToArray())
+                    Assert.Equal({"P5PLC02", "P5PLC01"}, ShownIn(view, "qCshTrnID").ToArray())
                     Assert.Equal(400000D, CDec(view.GetRowCellValue(1, "CashLeft")))
                     Assert.Equal(328.77D, CDec(view.GetRowCellValue(1, "InterestDue")))
 
@@ -615,17 +603,17 @@ Public Class ScreensOfPiece5Tests
                     view.SetRowCellValue(1, "Injection", 20000)
                     Press(UC, "btnSave")
                     Assert.Contains(FendarenMultilingual.Class_EN_US.Str_MsgTotal & "1" & FendarenMultilingual.Class_EN_US.Str_MsgEditedSuccessful, Messages)
-                    Assert.Equal(120000.0, CDbl(view.GetRowCellValue(Listed(view, "qCshTrnID").IndexOf("P5PLC01"), "Total")))
+                    Assert.Equal(120000.0, CDbl(view.GetRowCellValue(ShownIn(view, "qCshTrnID").IndexOf("P5PLC01"), "Total")))
 
                     ' over the limit again: the breach, double-clicked, is approved in the breach management
                     ' window (closing it with no remark is refused), and the save then keeps the approval
-                    Dim row01 As Integer = Listed(view, "qCshTrnID").IndexOf("P5PLC01")
+                    Dim row01 As Integer = ShownIn(view, "qCshTrnID").IndexOf("P5PLC01")
                     view.SetRowCellValue(row01, "Injection", 60000)
                     view.SetRowCellValue(row01, "Selection", True)
                     Press(UC, "btnSave")
                     WhenShown(Of FrmCashBreachManagement)(Sub(f)
                                                               Dim breaches As GridView = ViewOf(f, "GridControl1")
-                                                              breachListed = Listed(breaches, "qEventTrxID")
+                                                              breachListed = ShownIn(breaches, "qEventTrxID")
                                                               breaches.SetRowCellValue(0, "Approved", True)
                                                               f.Close()
                                                               closeRefused = f.Visible
@@ -682,7 +670,7 @@ Public Class ScreensOfPiece5Tests
                     valueDate.DateTime = New Date(2027, 4, 16)
                     Press(UC, "btnLoadAll")
                     Dim view As GridView = ViewOf(UC, "GridControl1")
-                    Dim masters As List(Of String) = Listed(view, "qMasterID")
+                    Dim masters As List(Of String) = ShownIn(view, "qMasterID")
                     Assert.Equal({"P5MAT01", "P5MAT02"}, masters.OrderBy(Function(m) m).ToArray())
                     Dim first As Integer = masters.IndexOf("P5MAT01")
                     Assert.Equal(600D, CDec(view.GetRowCellValue(first, "LastProfit")))
@@ -710,7 +698,7 @@ Public Class ScreensOfPiece5Tests
                                                               Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtValueDate").DateTime = New Date(2027, 4, 16)
                                                               Press(f, "btnList")
                                                               Dim deals As GridView = ViewOf(f, "GcProposeTrnList")
-                                                              proposed = Listed(deals, "qMasterID")
+                                                              proposed = ShownIn(deals, "qMasterID")
                                                               Dim a As Integer = proposed.IndexOf("P5MAT01")
                                                               proposedID = CStr(deals.GetRowCellValue(a, "qCshTrnID"))
                                                               interestDue = CDec(deals.GetRowCellValue(a, "InterestDue"))
@@ -721,10 +709,10 @@ Public Class ScreensOfPiece5Tests
                                                               deals.SetRowCellValue(a, "Adjustment", 555)
                                                               deals.SetRowCellValue(a, "Selection", True)
                                                               Press(f, "btnUpdate")
-                                                              deals.SetRowCellValue(Listed(deals, "qMasterID").IndexOf("P5MAT02"), "Selection", True)
+                                                              deals.SetRowCellValue(ShownIn(deals, "qMasterID").IndexOf("P5MAT02"), "Selection", True)
                                                               Answers.Enqueue(DialogResult.Yes)
                                                               Press(f, "btnDelete")
-                                                              proposedAfter = Listed(deals, "qMasterID")
+                                                              proposedAfter = ShownIn(deals, "qMasterID")
                                                           End Sub)
                     Messages.Clear()
                     Press(UC, "btnEdit")
@@ -758,7 +746,7 @@ Public Class ScreensOfPiece5Tests
                     placementDate.DateTime = New Date(2027, 3, 24)
                     Press(UC, "btnLoadAll")
                     Dim view As GridView = ViewOf(UC, "gcDetail")
-                    Dim ids As List(Of String) = Listed(view, "qCshTrnID")
+                    Dim ids As List(Of String) = ShownIn(view, "qCshTrnID")
                     Assert.Equal({"P5PLC03", "P5PLC04"}, ids.OrderBy(Function(t) t).ToArray())
                     Dim fund04 As Integer = ids.IndexOf("P5PLC03")
                     Assert.Equal(500000D, CDec(view.GetRowCellValue(fund04, "CashAvailable")))

@@ -6,14 +6,6 @@ Imports ObreRo
 ' the rows it lists come from the server stand-in's store, a row it saves is found there and listed again.
 Public Class SdfServiceScreensTests
 
-    Private Shared Function Column(ByVal view As GridView, ByVal field As String) As List(Of String)
-        Dim values As New List(Of String)
-        For i As Integer = 0 To view.RowCount - 1
-            values.Add(Convert.ToString(view.GetRowCellValue(i, field)))
-        Next
-        Return values
-    End Function
-
     Private Shared Function StoreRows(ByVal table As String, ByVal filter As String) As DataRow()
         Return AppServer.Store.Table(table).Select(filter)
     End Function
@@ -33,25 +25,25 @@ Public Class SdfServiceScreensTests
         OpenTab(oUC, "SOD EOD List",
                 Sub()
                     Dim view As GridView = Find(Of DevExpress.XtraGrid.GridControl)(oUC, "GridControl1").MainView
-                    Assert.Contains("SCRIPT01", Column(view, "qScriptID"))
-                    Dim row As Integer = Column(view, "qScriptID").IndexOf("SCRIPT02")
+                    Assert.Contains("SCRIPT01", ShownIn(view, "qScriptID"))
+                    Dim row As Integer = ShownIn(view, "qScriptID").IndexOf("SCRIPT02")
                     Dim strip As ToolStrip = oUC._ToolBar
                     Assert.False(strip.Items("btnSave1").Enabled)
                     strip.Items("btnEdit1").PerformClick()
                     view.SetRowCellValue(row, "ScriptDesc", "not kept")
                     Answers.Enqueue(DialogResult.No)
                     strip.Items("btnSave1").PerformClick()
-                    Assert.Equal("SODEOD 2", Column(view, "ScriptDesc")(Column(view, "qScriptID").IndexOf("SCRIPT02")))
+                    Assert.Equal("SODEOD 2", ShownIn(view, "ScriptDesc")(ShownIn(view, "qScriptID").IndexOf("SCRIPT02")))
 
                     strip.Items("btnEdit1").PerformClick()
-                    row = Column(view, "qScriptID").IndexOf("SCRIPT02")
+                    row = ShownIn(view, "qScriptID").IndexOf("SCRIPT02")
                     view.SetRowCellValue(row, "ScriptDesc", newDesc)
                     view.SetRowCellValue(row, "Sequence1", "7")
                     Answers.Enqueue(DialogResult.Yes)
                     strip.Items("btnSave1").PerformClick()
-                    row = Column(view, "qScriptID").IndexOf("SCRIPT02")
-                    Assert.Equal(newDesc, Column(view, "ScriptDesc")(row))
-                    Assert.Equal("7", Column(view, "Sequence1")(row))
+                    row = ShownIn(view, "qScriptID").IndexOf("SCRIPT02")
+                    Assert.Equal(newDesc, ShownIn(view, "ScriptDesc")(row))
+                    Assert.Equal("7", ShownIn(view, "Sequence1")(row))
                 End Sub)
         Dim saved As DataRow = StoreRows("BoAAASODEODSdf", "qScriptID = 'SCRIPT02'").Single()
         Assert.Equal(newDesc, CStr(saved("ScriptDesc")))
@@ -70,7 +62,7 @@ Public Class SdfServiceScreensTests
         OpenTab(oUC, "Cash Counter Party Group",
                 Sub()
                     Dim grid As GridUC = Find(Of GridUC)(oUC, "GridUC1")
-                    Assert.Contains("CSHCPG01", Column(grid._GridView, "qCshCPGroup"))
+                    Assert.Contains("CSHCPG01", ShownIn(grid._GridView, "qCshCPGroup"))
                     WhenShown(Of FormCounterPartyGroup)(Sub(f)
                                                             Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtGroup").Text = group
                                                             Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtDescription").Text = "Placement banks"
@@ -82,7 +74,7 @@ Public Class SdfServiceScreensTests
                                                             Press(f, "BtnSave")
                                                         End Sub)
                     grid._ToolBar.Items("BtnNew1").PerformClick()
-                    Dim listed As List(Of String) = Column(grid._GridView, "qCshCPGroup")
+                    Dim listed As List(Of String) = ShownIn(grid._GridView, "qCshCPGroup")
                     Assert.Contains(group, listed)
 
                     grid._GridView.FocusedRowHandle = listed.IndexOf(group)
@@ -108,13 +100,13 @@ Public Class SdfServiceScreensTests
         OpenDialog(frmTemp,
                    Sub()
                        Dim view As GridView = Find(Of DevExpress.XtraGrid.GridControl)(frmTemp, "gcGeneralStatic").MainView
-                       Assert.Contains("TABLE01", Column(view, "qTable"))
-                       Dim row As Integer = Column(view, "qColumn").IndexOf("PriceSource")
+                       Assert.Contains("TABLE01", ShownIn(view, "qTable"))
+                       Dim row As Integer = ShownIn(view, "qColumn").IndexOf("PriceSource")
                        view.FocusedRowHandle = row
                        Dim btnEdit As Button = Find(Of Button)(frmTemp, "btnEdit")
                        Assert.Equal(Class_EN_US.Str_Active, btnEdit.Text)
                        Press(frmTemp, "btnEdit")
-                       row = Column(view, "qColumn").IndexOf("PriceSource")
+                       row = ShownIn(view, "qColumn").IndexOf("PriceSource")
                        Assert.True(CBool(view.GetRowCellValue(row, "Active")))
                        view.FocusedRowHandle = -1
                        view.FocusedRowHandle = row
@@ -135,7 +127,7 @@ Public Class SdfServiceScreensTests
         OpenTab(oUC, "BND Rating Agency",
                 Sub()
                     Dim grid As GridUC = Find(Of GridUC)(oUC, "GridUC1")
-                    Assert.Contains("MARC", Column(grid._GridView, "Agency"))
+                    Assert.Contains("MARC", ShownIn(grid._GridView, "Agency"))
                     WhenShown(Of FormBNDRatingAgency)(Sub(f)
                                                           Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtAgency").Text = agency
                                                           Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtRank").Text = "one"
@@ -151,9 +143,9 @@ Public Class SdfServiceScreensTests
                                                           Press(f, "BtnSave")
                                                       End Sub)
                     grid._ToolBar.Items("BtnNew1").PerformClick()
-                    Dim listed As List(Of String) = Column(grid._GridView, "Agency")
+                    Dim listed As List(Of String) = ShownIn(grid._GridView, "Agency")
                     Assert.Contains(agency, listed)
-                    Assert.Equal("A1", Column(grid._GridView, "Rating")(listed.IndexOf(agency)))
+                    Assert.Equal("A1", ShownIn(grid._GridView, "Rating")(listed.IndexOf(agency)))
 
                     grid._GridView.FocusedRowHandle = listed.IndexOf(agency)
                     WhenShown(Of FormBNDRatingAgency)(Sub(f)
@@ -163,8 +155,8 @@ Public Class SdfServiceScreensTests
                                                           Press(f, "BtnSave")
                                                       End Sub)
                     grid._ToolBar.Items("ToolStripButton3").PerformClick()
-                    listed = Column(grid._GridView, "Agency")
-                    Assert.Equal("A2", Column(grid._GridView, "Rating")(listed.IndexOf(agency)))
+                    listed = ShownIn(grid._GridView, "Agency")
+                    Assert.Equal("A2", ShownIn(grid._GridView, "Rating")(listed.IndexOf(agency)))
                 End Sub)
         Dim saved As DataRow = StoreRows("aaBndRatingPdf", "Agency = '" & agency & "'").Single()
         Assert.Equal("A2", CStr(saved("Rating")))
@@ -190,7 +182,7 @@ Public Class SdfServiceScreensTests
                             Assert.Contains(Class_EN_US.Str_SelectFund, Messages)
                             fund.SetMyValue("FUND03")
                             Press(f, "BtnSearch")
-                            Dim usd As Integer = Column(view, "HedgeCurrency").IndexOf("USD")
+                            Dim usd As Integer = ShownIn(view, "HedgeCurrency").IndexOf("USD")
                             Assert.Equal(50D, CDec(view.GetRowCellValue(usd, "MinHedgeRatio")))
                             Assert.Equal(90D, CDec(view.GetRowCellValue(usd, "MaxHedgeRatio")))
                             view.SetRowCellValue(usd, "MinHedgeRatio", 95D)
@@ -202,7 +194,7 @@ Public Class SdfServiceScreensTests
                             Press(f, "BtnSave")
                             fund.SetMyValue("FUND03")
                             Press(f, "BtnSearch")
-                            listedAgain.AddRange(Column(view, "HedgeCurrency").Select(Function(c, i) c & " " & CDec(view.GetRowCellValue(i, "MinHedgeRatio")).ToString("0.##") & "-" & CDec(view.GetRowCellValue(i, "MaxHedgeRatio")).ToString("0.##")))
+                            listedAgain.AddRange(ShownIn(view, "HedgeCurrency").Select(Function(c, i) c & " " & CDec(view.GetRowCellValue(i, "MinHedgeRatio")).ToString("0.##") & "-" & CDec(view.GetRowCellValue(i, "MaxHedgeRatio")).ToString("0.##")))
                         End Sub)
                     Press(uc, "btnSetTargetRatio")
                 End Sub)
@@ -224,7 +216,7 @@ Public Class SdfServiceScreensTests
         OpenTab(screen, "EQT Broker List",
                 Sub()
                     Dim view As GridView = Find(Of DevExpress.XtraGrid.GridControl)(screen, "gcEQTBrokerList").MainView
-                    Assert.Contains("BRK01", Column(view, "qCPCode"))
+                    Assert.Contains("BRK01", ShownIn(view, "qCPCode"))
                     Dim fill = Sub(f As FormEQTBroker, broker As String, vetoValue As String)
                                    Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbBroker").SetMyValue(broker)
                                    Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbFundCode").SetMyValue("FUND03")
@@ -241,7 +233,7 @@ Public Class SdfServiceScreensTests
                                                     Press(f, "BtnSave")
                                                 End Sub)
                     screen.ToolStrip1.Items("ToolStripButton1").PerformClick()
-                    Dim row As Integer = Column(view, "VetoValues").IndexOf(veto)
+                    Dim row As Integer = ShownIn(view, "VetoValues").IndexOf(veto)
                     Assert.Equal("BNK01", CStr(view.GetRowCellValue(row, "qCPCode")))
                     Assert.Equal("FUND03", CStr(view.GetRowCellValue(row, "qFundCode")))
 
@@ -252,7 +244,7 @@ Public Class SdfServiceScreensTests
                                                     Press(f, "BtnSave")
                                                 End Sub)
                     screen.ToolStrip1.Items("ToolStripButton1").PerformClick()
-                    listed.AddRange(Column(view, "VetoValues"))
+                    listed.AddRange(ShownIn(view, "VetoValues"))
                 End Sub)
         Assert.Contains(veto & "B", listed)
         Assert.DoesNotContain(veto, listed)
@@ -317,7 +309,7 @@ Public Class SdfServiceScreensTests
         OpenTab(uc, "Bank Accounts",
                 Sub()
                     Dim grid As GridUC = Find(Of GridUC)(uc, "GridUC2")
-                    Assert.Contains("BANKAC02", Column(grid._GridView, "qBankAccNo"))
+                    Assert.Contains("BANKAC02", ShownIn(grid._GridView, "qBankAccNo"))
                     WhenShown(Of FormBankAccount2)(
                         Sub(f)
                             Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtBankAccNo").Text = accNo
@@ -335,8 +327,8 @@ Public Class SdfServiceScreensTests
                             Press(f, "BtnOK")
                         End Sub)
                     grid._ToolBar.Items("BtnNew1").PerformClick()
-                    Dim listed As List(Of String) = Column(grid._GridView, "qBankAccNo")
-                    names.Add(Column(grid._GridView, "BankAccName")(listed.IndexOf(accNo)))
+                    Dim listed As List(Of String) = ShownIn(grid._GridView, "qBankAccNo")
+                    names.Add(ShownIn(grid._GridView, "BankAccName")(listed.IndexOf(accNo)))
 
                     grid._GridView.FocusedRowHandle = listed.IndexOf(accNo)
                     WhenShown(Of FormBankAccount2)(
@@ -347,8 +339,8 @@ Public Class SdfServiceScreensTests
                             Press(f, "BtnOK")
                         End Sub)
                     grid._ToolBar.Items("ToolStripButton3").PerformClick()
-                    listed = Column(grid._GridView, "qBankAccNo")
-                    names.Add(Column(grid._GridView, "BankAccName")(listed.IndexOf(accNo)))
+                    listed = ShownIn(grid._GridView, "qBankAccNo")
+                    names.Add(ShownIn(grid._GridView, "BankAccName")(listed.IndexOf(accNo)))
                 End Sub)
         Assert.Equal({"Fund three current", "Fund three operating"}, names.ToArray())
         Dim saved As DataRow = StoreRows("aaAAABankAccountSdf", "qBankAccNo = '" & accNo & "'").Single()
@@ -368,9 +360,9 @@ Public Class SdfServiceScreensTests
         OpenTab(oUC, "Start Of Day | End Of Day",
                 Sub()
                     Dim view As GridView = oUC.GridSeq.MainView
-                    sod.AddRange(Column(view, "qScriptID"))
+                    sod.AddRange(ShownIn(view, "qScriptID"))
                     oUC.RadioGrpProcess.EditValue = "EOD"
-                    eod.AddRange(Column(view, "qScriptID"))
+                    eod.AddRange(ShownIn(view, "qScriptID"))
                 End Sub)
         Assert.Equal({"P12SOD01", "P12SOD02"}, sod.Where(Function(c) c.StartsWith("P12")).ToArray())
         Assert.Equal({"P12EOD01"}, eod.Where(Function(c) c.StartsWith("P12")).ToArray())
@@ -389,7 +381,7 @@ Public Class SdfServiceScreensTests
         OpenTab(uc, "Notification Management",
                 Sub()
                     Dim grid As GridUC = Find(Of GridUC)(uc, "GridUC1")
-                    Assert.Contains("FUNCTI01", Column(grid._GridView, "qFunction"))
+                    Assert.Contains("FUNCTI01", ShownIn(grid._GridView, "qFunction"))
                     WhenShown(Of FormNotificationRole)(Sub(f)
                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbFunction").SetMyValue(functionId)
                                                            Press(f, "BtnSave")
@@ -398,7 +390,7 @@ Public Class SdfServiceScreensTests
                                                            Press(f, "BtnSave")
                                                        End Sub)
                     grid._ToolBar.Items("BtnNew1").PerformClick()
-                    afterAdd.AddRange(Column(grid._GridView, "qFunction"))
+                    afterAdd.AddRange(ShownIn(grid._GridView, "qFunction"))
                     WhenShown(Of FormNotificationRole)(Sub(f)
                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbFunction").SetMyValue(functionId)
                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbRole").SetMyValue("ROLE01")
@@ -406,10 +398,10 @@ Public Class SdfServiceScreensTests
                                                            Assert.True(f.Visible)
                                                        End Sub)
                     grid._ToolBar.Items("BtnNew1").PerformClick()
-                    grid._GridView.FocusedRowHandle = Column(grid._GridView, "qFunction").IndexOf(functionId)
+                    grid._GridView.FocusedRowHandle = ShownIn(grid._GridView, "qFunction").IndexOf(functionId)
                     Answers.Enqueue(DialogResult.Yes)
                     grid._ToolBar.Items("ToolStripButton4").PerformClick()
-                    afterDelete.AddRange(Column(grid._GridView, "qFunction"))
+                    afterDelete.AddRange(ShownIn(grid._GridView, "qFunction"))
                 End Sub)
         Assert.Contains(functionId, afterAdd)
         Assert.Contains(Class_EN_US.Str_RecordExist, Messages)

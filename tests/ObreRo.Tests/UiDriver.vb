@@ -277,6 +277,20 @@ Public Module UiDriver
         Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
     End Function
 
+    ''' <summary>The main view of the grid of that name.</summary>
+    Public Function ViewOf(ByVal root As Control, ByVal gridName As String) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(Find(Of DevExpress.XtraGrid.GridControl)(root, gridName).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    ''' <summary>The values of the field in the rows the view shows, in its order, as text.</summary>
+    Public Function ShownIn(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String) As List(Of String)
+        Dim values As New List(Of String)
+        For i As Integer = 0 To view.RowCount - 1
+            values.Add(Convert.ToString(view.GetRowCellValue(i, field)))
+        Next
+        Return values
+    End Function
+
     ''' <summary>Loads a look-up's list with its button (Ellipsis unless told) and picks the value.</summary>
     Public Sub PickFromList(ByVal root As Control, ByVal name As String, ByVal value As Object, Optional ByVal kind As DevExpress.XtraEditors.Controls.ButtonPredefines = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis)
         Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)
