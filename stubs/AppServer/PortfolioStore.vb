@@ -38,4 +38,28 @@ Public Module PortfolioStore
         Return rows.Rows.Cast(Of DataRow).Where(Function(r) IsNumeric(r(column))).Sum(Function(r) CDec(r(column)))
     End Function
 
+    ''' <summary>The fund's latest NAV (BoAAANavTwrrHst, 0 when it has none).</summary>
+    Public Function LatestNav(ByVal fundCode As String) As Double
+        Return Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+    End Function
+
+    ''' <summary>
+    ''' Each fund row of the allocation table gets its NAV (latest) and the room the fund's limits leave
+    ''' for the stock as MaxLimit, MaxLimitAdj and Threshold (no rule: no limit), exchange rate 1.
+    ''' </summary>
+    Public Sub FillLimitRoom(ByVal allocation As DataTable, ByVal stockCode As String)
+        For Each row As DataRow In allocation.Rows
+            If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+            Dim fundCode As String = Text(row("qFundCode"))
+            Dim hasRule As Boolean, ruleMax As Double
+            Dim room As Double = AvailableLimit(fundCode, stockCode, 0, hasRule, ruleMax)
+            row("NAV") = LatestNav(fundCode)
+            row("MaxLimit") = room
+            row("MaxLimitAdj") = room
+            row("Threshold") = room
+            row("ExchangeRate") = 1
+            row("LimitFlag") = hasRule
+        Next
+    End Sub
+
 End Module

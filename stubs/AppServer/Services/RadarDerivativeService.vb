@@ -9,18 +9,7 @@ Namespace Services
         Public Sub AssignGENLimit(ByRef DTSelect As DataTable, ByVal NewStockCode As String, ByVal TrnMode As String, ByVal Day As Integer, ByVal AccDate As Date, ByVal arg5 As String) Implements IRadarDerivativeService.AssignGENLimit
             ' Each fund's NAV (its latest) and the room its limits leave for the product (no rule: no
             ' limit); the threshold is the limit itself.
-            For Each row As DataRow In DTSelect.Rows
-                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
-                Dim fundCode As String = Text(row("qFundCode"))
-                Dim hasRule As Boolean, ruleMax As Double
-                Dim room As Double = AvailableLimit(fundCode, NewStockCode, 0, hasRule, ruleMax)
-                row("NAV") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
-                row("MaxLimit") = room
-                row("MaxLimitAdj") = room
-                row("Threshold") = room
-                row("ExchangeRate") = 1
-                row("LimitFlag") = hasRule
-            Next
+            FillLimitRoom(DTSelect, NewStockCode)
         End Sub
 
         Public Sub DeleteYCurve(ByVal DateValue As Date, ByVal qBenchmarkCode As String, ByVal TenorYr As String) Implements IRadarDerivativeService.DeleteYCurve

@@ -463,18 +463,7 @@ Namespace Services
             Next
             If Not dt.Columns.Contains("LimitFlag") Then dt.Columns.Add("LimitFlag", GetType(Boolean))
             If Not dt.Columns.Contains("qFundCode") Then Return
-            For Each row As DataRow In dt.Rows
-                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
-                Dim fundCode As String = Text(row("qFundCode"))
-                Dim hasRule As Boolean, ruleMax As Double
-                Dim room As Double = AvailableLimit(fundCode, StockCode, 0, hasRule, ruleMax)
-                row("NAV") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
-                row("MaxLimit") = room
-                row("MaxLimitAdj") = room
-                row("Threshold") = room
-                row("ExchangeRate") = 1
-                row("LimitFlag") = hasRule
-            Next
+            FillLimitRoom(dt, StockCode)
         End Sub
 
         Public Sub IRSFixing(ByVal DtOri As DataTable, ByVal FixDate As Date, ByVal AutoSettle As Boolean, ByVal IntInAdv As Boolean) Implements IRadarPortFolioService.IRSFixing

@@ -458,7 +458,7 @@ Namespace Services
 
         Public Function GetNAVByFund(ByVal FundCode As String) As Decimal Implements IRadarStockService.GetNAVByFund
             ' The fund's latest NAV.
-            Return CDec(Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), FundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault())
+            Return CDec(LatestNav(FundCode))
         End Function
 
         Public Function GetNAVTWRRByFundDate(ByVal GetBoBizDate As Date, ByVal qFundCode As String) As DsProGenBo.BoAAANavTwrrHstDataTable Implements IRadarStockService.GetNAVTWRRByFundDate
@@ -506,7 +506,7 @@ Namespace Services
                 row("FundCurrency") = Find("FundCurrency", "aaAAAFundSdf", "qFundCode", fundCode)
                 ' The fund's omnibus group (a group of type OMNIBUS it is assigned to), "N/A" when it has none.
                 If IsDBNull(row("OmnibusGrp")) Then row("OmnibusGrp") = If(Table("aaAAAFundGrpAssignSdf").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).Select(Function(r) Text(r("qFundGrpCode"))).FirstOrDefault(Function(g) Same(Find("FundGrpType", "aaAAAFundGrpSdf", "qFundGrpCode", g), "OMNIBUS")), "N/A")
-                row("FundValue") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+                row("FundValue") = LatestNav(fundCode)
                 row("ERate") = If(Num(row("ExchgRateSF")) = 0, 1, Num(row("ExchgRateSF")))
                 row("CurrentHolding") = SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", fundCode, "qStockCode", Text(row("qStockCode")))
                 row("Quantity") = If(allocated, Num(row("AlloQty")), Num(row("OrderQty")))
@@ -566,7 +566,7 @@ Namespace Services
             Next
             result.Columns.Add("TradeDate", GetType(Date))
             result.Columns.Add("SettleDate", GetType(Date))
-            Dim nav As Double = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), FundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+            Dim nav As Double = LatestNav(FundCode)
             Dim held = Table("BoAAAPositionMstHst").Select().Where(Function(r) Same(r("qFundCode"), FundCode) AndAlso Text(Find("qProductType", "aaAAASecuritySdf", "qStockCode", Text(r("qStockCode")))) = "EQT").GroupBy(Function(r) Text(r("qStockCode")))
             For Each stock In held
                 Dim holding As Double = stock.Sum(Function(r) Num(r("UnitFaceValue")))
