@@ -44,6 +44,16 @@ Public Module Files
         If IO.File.Exists(file) Then IO.File.Delete(file)
     End Sub
 
+    ''' <summary>Sends the mail as the server does, short of the network: written as an .eml file into the
+    ''' server's Outbox folder (AppServerFiles/Outbox of the temporary directory).</summary>
+    Public Sub SendToOutbox(ByVal mail As Net.Mail.MailMessage)
+        Dim outbox As String = Path.Combine(Path.GetTempPath(), "AppServerFiles", "Outbox")
+        Directory.CreateDirectory(outbox)
+        Using smtp As New Net.Mail.SmtpClient() With {.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.SpecifiedPickupDirectory, .PickupDirectoryLocation = outbox}
+            smtp.Send(mail)
+        End Using
+    End Sub
+
     Private Function FilePath(ByVal folder As String, ByVal fileName As String) As String
         Return Path.Combine(Path.GetTempPath(), "AppServerFiles", Path.GetFileName(If(folder, "")), Path.GetFileName(fileName))
     End Function

@@ -25,11 +25,7 @@ Namespace Services
                 mail.Subject = v_sSubject
                 mail.Body = v_sBody
                 mail.IsBodyHtml = If(v_sBody, "").Contains("</")
-                Dim outbox As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppServerFiles", "Outbox")
-                IO.Directory.CreateDirectory(outbox)
-                Using smtp As New Net.Mail.SmtpClient() With {.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.SpecifiedPickupDirectory, .PickupDirectoryLocation = outbox}
-                    smtp.Send(mail)
-                End Using
+                Files.SendToOutbox(mail)
             End Using
         End Sub
 

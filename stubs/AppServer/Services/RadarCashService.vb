@@ -80,11 +80,7 @@ Namespace Services
                     End If
                     stream.Position = 0
                     mail.Attachments.Add(New Net.Mail.Attachment(stream, "PlacementSlip_" & FundGrpCode & If(excel, ".xlsx", ".pdf")))
-                    Dim outbox As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppServerFiles", "Outbox")
-                    IO.Directory.CreateDirectory(outbox)
-                    Using smtp As New Net.Mail.SmtpClient() With {.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.SpecifiedPickupDirectory, .PickupDirectoryLocation = outbox}
-                        smtp.Send(mail)
-                    End Using
+                    Files.SendToOutbox(mail)
                 End Using
                 Return "DONE"
             Catch ex As Exception
