@@ -11,13 +11,13 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub ContractNoteListsTheCounterpartysDealsOfTheDayAndSavesTheNoteKeyedIn()
         SignIn()
         Dim oUC As New UcRPEQTContractNoteScr
-        Tab(oUC, "Contract Note", Sub()
+        OpenTabCheckingLoad(oUC, "Contract Note", Sub()
                                       Dim grid As GridControl = Find(Of GridControl)(oUC, "GridTran")
                                       Find(Of DateEdit)(oUC, "DtTradedate").DateTime = #11/3/2026#
                                       ' No counterparty chosen: nothing is listed.
                                       Assert.Null(grid.DataSource)
                                       Pick(oUC, "CmbCPCode", "BRK01")
-                                      Assert.Equal(New String() {"CNT00001", "CNT00002"}, Column(grid, "qEventTrxID").ToArray())
+                                      Assert.Equal(New String() {"CNT00001", "CNT00002"}, ListedIn(grid, "qEventTrxID").ToArray())
 
                                       Dim view As GridView = Find(Of GridControl)(oUC, "GridTran").MainView
                                       view.SetRowCellValue(1, "ContractNote", "CN-H19B-0002")
@@ -37,10 +37,10 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub FreezingBonusUnitsFreezesTheWholeHoldingAndRefusesToUnfreezeWhatIsNotFrozen()
         SignIn()
         Dim oUC As New UcRPFreezeBonusUnitTrn
-        Tab(oUC, "Freezing Bonus Unit Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Freezing Bonus Unit Screen", Sub()
                                                    Dim grid As GridControl = Find(Of GridControl)(oUC, "GridFreeze")
                                                    TypeInto(Find(Of LookUpEdit)(oUC, "CmbFreezeStock"), "5347")
-                                                   Assert.Equal(New String() {"FRZM0001", "FRZM0002"}, Column(grid, "qMasterID").ToArray())
+                                                   Assert.Equal(New String() {"FRZM0001", "FRZM0002"}, ListedIn(grid, "qMasterID").ToArray())
 
                                                    ' Nothing frozen on the second holding yet: unfreezing it is refused.
                                                    Dim view As GridView = grid.MainView
@@ -74,15 +74,15 @@ Public Class ScreensOfPiece3TransactionTests
         Dim eodDone As DataRow = StoreRows("_Setting").First(Function(r) Convert.ToString(r("S_Name")) = "EODCompleted_OP_UW")
         Dim eodBefore As Object = eodDone("S_Value")
         Try
-            Tab(oUC, "Transaction Reversal Screen", Sub()
+            OpenTabCheckingLoad(oUC, "Transaction Reversal Screen", Sub()
                                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcTranList")
                                                         Find(Of DateEdit)(oUC, "dtpTranDate").DateTime = #12/1/2026#
                                                         Pick(oUC, "cmbFundCode", "FUND04")
                                                         Pick(oUC, "cmbStockCode", "5347")
                                                         Press(oUC, "btnListTran")
                                                         ' The deals traded from that date on, the settled one marked.
-                                                        Assert.Equal(New String() {"REVT0001", "REVT0002"}, Column(grid, "qEventTrxID").ToArray())
-                                                        Assert.Equal(New String() {"True", "False"}, Column(grid, "Settled").ToArray())
+                                                        Assert.Equal(New String() {"REVT0001", "REVT0002"}, ListedIn(grid, "qEventTrxID").ToArray())
+                                                        Assert.Equal(New String() {"True", "False"}, ListedIn(grid, "Settled").ToArray())
 
                                                         ' While the end of day integration has not completed, nothing is reversed.
                                                         eodDone("S_Value") = "False"
@@ -102,7 +102,7 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Press(oUC, "btnReverse")
                                                         Assert.Contains("1" & MYLanguage.Str_TransactionReversed, Messages)
                                                         ' Listed again, the reversed deal is gone.
-                                                        Assert.Equal(New String() {"REVT0001"}, Column(grid, "qEventTrxID").ToArray())
+                                                        Assert.Equal(New String() {"REVT0001"}, ListedIn(grid, "qEventTrxID").ToArray())
                                                     End Sub)
         Finally
             eodDone("S_Value") = eodBefore
@@ -113,7 +113,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub CashReservationRefusesADatePastAndSavesAndListsTheReservation()
         SignIn()
         Dim oUC As New UCRPCashReservation
-        Tab(oUC, "Cash Reservation", Sub()
+        OpenTabCheckingLoad(oUC, "Cash Reservation", Sub()
                                          Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
                                          Pick(oUC, "cmbFundCode", "FUND02")
                                          Pick(oUC, "cmbSettCur", "MYR")
@@ -141,7 +141,7 @@ Public Class ScreensOfPiece3TransactionTests
                                          ' The screen is cleared for the next one, and the list shows the reservation saved.
                                          Assert.Equal("", amount.Text)
                                          Press(oUC, "btnList")
-                                         Assert.Contains("H19B reserve", Column(Find(Of GridControl)(oUC, "gcCshTrn"), "Remarks"))
+                                         Assert.Contains("H19B reserve", ListedIn(Find(Of GridControl)(oUC, "gcCshTrn"), "Remarks"))
                                      End Sub)
     End Sub
 
@@ -149,19 +149,19 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub GenerateCorporateEventListsTheDaysEventsGeneratesTheOneSelectedAndDeletesAnother()
         SignIn()
         Dim oUC As New UcRPExeCorpEvt
-        Tab(oUC, "Generate Corp. Event", Sub()
+        OpenTabCheckingLoad(oUC, "Generate Corp. Event", Sub()
                                              Dim grid As GridControl = Find(Of GridControl)(oUC, "GridControlExeCorpEvt")
                                              Find(Of DateEdit)(oUC, "dtExDate").DateTime = #11/5/2026#
                                              Press(oUC, "btnCorpRefresh")
-                                             Assert.Equal(New String() {"EVH19B01", "EVH19B02"}, Column(grid, "DECLAREID").ToArray())
-                                             Assert.Equal(New String() {"F", "F"}, Column(grid, "DECSTATUS").ToArray())
-                                             Assert.Equal("Malayan Banking Berhad", Column(grid, "StockName")(0))
+                                             Assert.Equal(New String() {"EVH19B01", "EVH19B02"}, ListedIn(grid, "DECLAREID").ToArray())
+                                             Assert.Equal(New String() {"F", "F"}, ListedIn(grid, "DECSTATUS").ToArray())
+                                             Assert.Equal("Malayan Banking Berhad", ListedIn(grid, "StockName")(0))
 
                                              ' The first is generated; its settlement currency, missing, is taken from its stock.
                                              Dim view As GridView = grid.MainView
                                              view.SetRowCellValue(0, "Select", True)
                                              Press(oUC, "btnGenerate")
-                                             Assert.Equal(New String() {"T", "F"}, Column(grid, "DECSTATUS").ToArray())
+                                             Assert.Equal(New String() {"T", "F"}, ListedIn(grid, "DECSTATUS").ToArray())
                                              Dim generated As DataRow = StoreRows("BoEqtEvtDeclareTrn").Single(Function(r) Convert.ToString(r("qEvtDeclareID")) = "EVH19B01")
                                              Assert.Equal("MYR", Convert.ToString(generated("SettleCurr")))
                                              ' Its dividend is booked for the fund holding the stock the day before: 20,000 units at 0.12 %.
@@ -174,7 +174,7 @@ Public Class ScreensOfPiece3TransactionTests
                                              view.SetRowCellValue(1, "Select", True)
                                              Answers.Enqueue(DialogResult.Yes)
                                              Press(oUC, "btnDelete")
-                                             Assert.Equal(New String() {"EVH19B01"}, Column(grid, "DECLAREID").ToArray())
+                                             Assert.Equal(New String() {"EVH19B01"}, ListedIn(grid, "DECLAREID").ToArray())
                                              Assert.DoesNotContain(StoreRows("BoEqtEvtDeclareTrn"), Function(r) Convert.ToString(r("qEvtDeclareID")) = "EVH19B02")
                                          End Sub)
     End Sub
@@ -183,15 +183,15 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub CashAdjustmentListsTheFundsPlacementsAndChangesTheRateOfTheOneSelected()
         SignIn()
         Dim oUC As New UCRPCashAdjustment
-        Tab(oUC, "Cash Adjustment", Sub()
+        OpenTabCheckingLoad(oUC, "Cash Adjustment", Sub()
                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "GCTrn")
                                         Pick(oUC, "cmbFundCode", "FUND03")
                                         Find(Of DateEdit)(oUC, "dtTradeDate").DateTime = #11/16/2026#
                                         Press(oUC, "btnSearch")
                                         ' The placement matured before that day is not listed; the rate shows in percent.
-                                        Assert.Equal(New String() {"CSHH19B01"}, Column(grid, "qMasterID").ToArray())
-                                        Assert.Equal(3.5D, CDec(Column(grid, "PurchaseYTM")(0)))
-                                        Assert.Equal("FDP", Column(grid, "qCshType")(0))
+                                        Assert.Equal(New String() {"CSHH19B01"}, ListedIn(grid, "qMasterID").ToArray())
+                                        Assert.Equal(3.5D, CDec(ListedIn(grid, "PurchaseYTM")(0)))
+                                        Assert.Equal("FDP", ListedIn(grid, "qCshType")(0))
 
                                         ' Nothing selected: nothing is changed.
                                         Press(oUC, "btnUpdate")
@@ -219,7 +219,7 @@ Public Class ScreensOfPiece3TransactionTests
         Dim description As String = "H19C audit fee " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Try
             eodDone("S_Value") = "True"
-            Tab(oUC, "Manual Journal Entry Screen", Sub()
+            OpenTabCheckingLoad(oUC, "Manual Journal Entry Screen", Sub()
                                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcLedger")
                                                         Press(oUC, "btnSingleEntry")
                                                         ListAndPick(oUC, "CmbFundCode", "FUND01")
@@ -231,12 +231,12 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Find(Of ComboBoxEdit)(oUC, "CmbLedgerType").SelectedIndex = 0
                                                         ' No amount: the line is not added.
                                                         Press(oUC, "btnAddLedger")
-                                                        Assert.Empty(Column(grid, "GLCode"))
+                                                        Assert.Empty(ListedIn(grid, "GLCode"))
 
                                                         Find(Of CalcEdit)(oUC, "calAmount").Value = 1200.5D
                                                         Press(oUC, "btnAddLedger")
-                                                        Assert.Equal(New String() {"610190"}, Column(grid, "Account").ToArray())
-                                                        Assert.EndsWith("-MYR001-610190", Column(grid, "GLCode")(0))
+                                                        Assert.Equal(New String() {"610190"}, ListedIn(grid, "Account").ToArray())
+                                                        Assert.EndsWith("-MYR001-610190", ListedIn(grid, "GLCode")(0))
                                                         ' One side only: out of balance by the amount, and it is not saved.
                                                         Assert.Equal(1200.5D, Find(Of CalcEdit)(oUC, "calOutOfBalance").Value)
                                                         Press(oUC, "btnMJournalSave")
@@ -260,7 +260,7 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Assert.Equal(New Decimal() {1200.5D, -1200.5D}, saved.Select(Function(r) Convert.ToDecimal(r("Amount"))).ToArray())
                                                         Assert.All(saved, Sub(r) Assert.Equal("P", Convert.ToString(r("ApprovalStatus"))))
                                                         ' The screen is cleared for the next journal.
-                                                        Assert.Empty(Column(grid, "GLCode"))
+                                                        Assert.Empty(ListedIn(grid, "GLCode"))
                                                     End Sub)
         Finally
             eodDone("S_Value") = eodBefore
@@ -271,13 +271,13 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub RepoUpliftmentListsUnmaturedPlacementsAndUpliftsTheOneTickedAtTheRateEntered()
         SignIn()
         Dim oUC As New UCRPRepoUpliftmentScr
-        Tab(oUC, "Repo Upliftment", Sub()
+        OpenTabCheckingLoad(oUC, "Repo Upliftment", Sub()
                                         Dim grid As GridControl = Find(Of GridControl)(oUC, "gcMMUpliftTrn")
                                         Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
                                         ' Repos are listed first; deposits when Fixed Deposit is chosen.
-                                        Assert.Equal(New String() {"RPH19C01", "RPH19C02"}, Column(grid, "qMasterID").ToArray())
+                                        Assert.Equal(New String() {"RPH19C01", "RPH19C02"}, ListedIn(grid, "qMasterID").ToArray())
                                         Find(Of RadioGroup)(oUC, "rgMMType").SelectedIndex = 1
-                                        Assert.Equal(New String() {"FDH19C01"}, Column(grid, "qMasterID").ToArray())
+                                        Assert.Equal(New String() {"FDH19C01"}, ListedIn(grid, "qMasterID").ToArray())
                                         Find(Of RadioGroup)(oUC, "rgMMType").SelectedIndex = 0
 
                                         ' Nothing ticked: nothing is uplifted.
@@ -298,7 +298,7 @@ Public Class ScreensOfPiece3TransactionTests
                                         Assert.Equal(150.75D, Convert.ToDecimal(uplifted("AccruedInterest")))
                                         Assert.Equal(bizDate.Date, CDate(uplifted("MaturityDate")).Date)
                                         ' Listed again, the uplifted repo is gone.
-                                        Assert.Equal(New String() {"RPH19C02"}, Column(grid, "qMasterID").ToArray())
+                                        Assert.Equal(New String() {"RPH19C02"}, ListedIn(grid, "qMasterID").ToArray())
                                     End Sub)
     End Sub
 
@@ -307,7 +307,7 @@ Public Class ScreensOfPiece3TransactionTests
         SignIn()
         Dim oUC As New UcRPCorpEvtDeclaration
         Dim remark As String = "H19C dividend " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Tab(oUC, "Corporate Event Declaration Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Corporate Event Declaration Screen", Sub()
                                                            Find(Of CheckEdit)(oUC, "ChkNewEvt").Checked = True
                                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbStock").SetMyValue("1155")
                                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbTranCode").SetMyValue("DV")
@@ -347,14 +347,14 @@ Public Class ScreensOfPiece3TransactionTests
         Dim eodBefore As Object = eodDone("S_Value")
         Try
             eodDone("S_Value") = "True"
-            Tab(oUC, "Simple Settlement Screen", Sub()
+            OpenTabCheckingLoad(oUC, "Simple Settlement Screen", Sub()
                                                      Dim grid As GridControl = Find(Of GridControl)(oUC, "gcUnsettleTran")
                                                      Pick(oUC, "CmbProductType", "EQT")
                                                      Press(oUC, "btnListTran")
-                                                     Dim listed As List(Of String) = Column(grid, "qEventTrxID")
+                                                     Dim listed As List(Of String) = ListedIn(grid, "qEventTrxID")
                                                      Assert.Contains("STLH19C01", listed)
                                                      Assert.Contains("STLH19C02", listed)
-                                                     Assert.All(Column(grid, "qProductType"), Sub(p) Assert.Equal("EQT", p))
+                                                     Assert.All(ListedIn(grid, "qProductType"), Sub(p) Assert.Equal("EQT", p))
 
                                                      Dim row As Integer = listed.IndexOf("STLH19C02")
                                                      TickCell(grid, row, "Selection")
@@ -367,8 +367,8 @@ Public Class ScreensOfPiece3TransactionTests
                                                      Press(oUC, "btnSaveSett")
                                                      Assert.Contains(String.Format(MYLanguage.Str_TotalSettledRecords, 1), Messages)
                                                      ' Listed again, the settled trade is gone and the other stays.
-                                                     Assert.DoesNotContain("STLH19C02", Column(grid, "qEventTrxID"))
-                                                     Assert.Contains("STLH19C01", Column(grid, "qEventTrxID"))
+                                                     Assert.DoesNotContain("STLH19C02", ListedIn(grid, "qEventTrxID"))
+                                                     Assert.Contains("STLH19C01", ListedIn(grid, "qEventTrxID"))
                                                  End Sub)
         Finally
             eodDone("S_Value") = eodBefore
@@ -399,7 +399,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub EquityDealEntryRefusesADealMissingItsFieldsAndStagesAPurchaseForUpload()
         SignIn()
         Dim oUC As New UcRPEQTDealEntryScr
-        Tab(oUC, "Equity Deal Entry Screen", Sub()
+        OpenTabCheckingLoad(oUC, "Equity Deal Entry Screen", Sub()
                                                  Dim deals As DataTable = CType(Find(Of GridControl)(oUC, "GridMst").DataSource, DataTable)
                                                  ' Entry by hand; nothing chosen yet: the deal is not staged.
                                                  Press(oUC, "BtnEntry")
@@ -430,7 +430,7 @@ Public Class ScreensOfPiece3TransactionTests
     Public Sub RollTransactionAsksBeforeRollingARangeLongerThanTheThresholdAndStopsWhenCancelled()
         SignIn()
         Dim oUc As New UcRPRollTransaction
-        Tab(oUc, "Roll Transaction Screen", Sub()
+        OpenTabCheckingLoad(oUc, "Roll Transaction Screen", Sub()
                                                 Find(Of DateEdit)(oUc, "dtpEndDate").DateTime = #12/10/2026#
                                                 Find(Of DateEdit)(oUc, "dtpStartdate").DateTime = #10/1/2026#
                                                 Answers.Enqueue(DialogResult.Cancel)
@@ -439,40 +439,6 @@ Public Class ScreensOfPiece3TransactionTests
                                                 ' Cancelled: nothing else is run or shown.
                                                 Assert.Single(Messages)
                                             End Sub)
-    End Sub
-
-    Private Shared Sub Tab(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
-        Dim loading As Boolean = True
-        Dim closer As New Timer With {.Interval = 100}
-        Dim early As New List(Of String)
-        AddHandler closer.Tick, Sub()
-                                    If Not loading Then Return
-                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        If open.GetType().Name.Contains("MessageBox") Then
-                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
-                                            open.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Dim failure As Exception = Nothing
-        Try
-            OpenTab(screen, title, Sub()
-                                       loading = False
-                                       Try
-                                           Assert.Empty(early)
-                                           stepOnScreen()
-                                       Catch ex As Exception
-                                           ' A failed step closes the tab host, then fails the test.
-                                           failure = ex
-                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
-                                       End Try
-                                   End Sub)
-        Finally
-            closer.Stop()
-        End Try
-        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
     End Sub
 
     ''' <summary>Opens a look-up's list with its own button (which loads it) and picks the value.</summary>
@@ -516,10 +482,6 @@ Public Class ScreensOfPiece3TransactionTests
     Private Shared Sub RaiseButtonClick(ByVal editor As Repository.RepositoryItemButtonEdit, ByVal button As Controls.EditorButton)
         GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, New Object() {editor, New Controls.ButtonPressedEventArgs(button)})
     End Sub
-
-    Private Shared Function Column(ByVal grid As GridControl, ByVal name As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(name))).ToList()
-    End Function
 
     Private Shared Function StoreRows(ByVal table As String) As DataRow()
         Return AppServer.Store.Table(table).Select()

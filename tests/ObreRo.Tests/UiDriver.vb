@@ -79,6 +79,49 @@ Public Module UiDriver
         End Try
     End Sub
 
+    ''' <summary>OpenTab; message boxes the screen shows while it loads (before the tab host is shown) are
+    ''' closed and recorded too, and fail the step.</summary>
+    Public Sub OpenTabCheckingLoad(ByVal screen As Control, ByVal title As String, ByVal stepOnScreen As Action)
+        Dim loading As Boolean = True
+        Dim closer As New Timer With {.Interval = 100}
+        Dim early As New List(Of String)
+        AddHandler closer.Tick, Sub()
+                                    If Not loading Then Return
+                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If open.GetType().Name.Contains("MessageBox") Then
+                                            Dim field As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            early.Add(If(field IsNot Nothing, CStr(field.GetValue(open)), open.Text))
+                                            open.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Dim failure As Exception = Nothing
+        Try
+            OpenTab(screen, title, Sub()
+                                       loading = False
+                                       Try
+                                           Assert.Empty(early)
+                                           stepOnScreen()
+                                       Catch ex As Exception
+                                           ' A failed step closes the tab host, then fails the test.
+                                           failure = ex
+                                           screen.FindForm().BeginInvoke(New Action(AddressOf screen.FindForm().Close))
+                                       End Try
+                                   End Sub)
+        Finally
+            closer.Stop()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
+    End Sub
+
+    ''' <summary>The wizard's command button that shows the given text.</summary>
+    Public Function WizardButton(ByVal wizard As DevExpress.XtraWizard.WizardControl, ByVal text As String) As Button
+        Dim found As Button = AllControls(wizard).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso b.Text = text)
+        Assert.True(found IsNot Nothing, "no button " & text & " on page " & wizard.SelectedPage.Name & " (messages: " & String.Join(" | ", Messages) & ")")
+        Return found
+    End Function
+
     ''' <summary>The home tab of a closed window refreshes its dashboard from a worker every 5 minutes,
     ''' on controls gone by then: its loop is ended (the worker leaves when it next wakes).</summary>
     Public Sub StopDashboard(ByVal window As Control)
@@ -90,6 +133,16 @@ Public Module UiDriver
     ''' <summary>The control and all the controls inside it, at any depth.</summary>
     Public Function AllControls(ByVal root As Control) As IEnumerable(Of Control)
         Return root.Controls.Cast(Of Control)().SelectMany(Function(c) (New Control() {c}).Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>The menu item of that name among the items or their drop-downs, at any depth (Nothing when none).</summary>
+    Public Function MenuItemOf(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
+        For Each item As ToolStripMenuItem In items.OfType(Of ToolStripMenuItem)()
+            If item.Name = name Then Return item
+            Dim found As ToolStripMenuItem = MenuItemOf(item.DropDownItems, name)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>Answers the next file dialog (Mono's file chooser, a window of Windows Forms itself) with that path.</summary>
@@ -216,9 +269,26 @@ Public Module UiDriver
         GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 2, 0, 0)})
     End Sub
 
-    ''' <summary>The values of that column in the rows the grid lists (deleted rows left out).</summary>
+    ''' <summary>The values of that column in the rows the grid lists (deleted rows left out), from a table or a view.</summary>
     Public Function ListedIn(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String) As List(Of String)
-        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
+        Dim table As DataTable = TryCast(grid.DataSource, DataTable)
+        If table Is Nothing AndAlso TypeOf grid.DataSource Is DataView Then table = CType(grid.DataSource, DataView).ToTable()
+        Assert.NotNull(table)
+        Return table.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToList()
+    End Function
+
+    ''' <summary>The main view of the grid of that name.</summary>
+    Public Function ViewOf(ByVal root As Control, ByVal gridName As String) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(Find(Of DevExpress.XtraGrid.GridControl)(root, gridName).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    ''' <summary>The values of the field in the rows the view shows, in its order, as text.</summary>
+    Public Function ShownIn(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String) As List(Of String)
+        Dim values As New List(Of String)
+        For i As Integer = 0 To view.RowCount - 1
+            values.Add(Convert.ToString(view.GetRowCellValue(i, field)))
+        Next
+        Return values
     End Function
 
     ''' <summary>Loads a look-up's list with its button (Ellipsis unless told) and picks the value.</summary>
