@@ -47,8 +47,7 @@ Namespace Services
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim hasRule As Boolean, ruleMax As Double
                 Dim room As Double = AvailableLimit(Text(row("qFundCode")), BndStock, 0, hasRule, ruleMax)
-                Dim fundCode As String = Text(row("qFundCode"))
-                row("NAV") = Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+                row("NAV") = LatestNav(Text(row("qFundCode")))
                 row("Veto") = "True"
                 row("VetoErr") = ""
                 row("MaxLimit") = room
