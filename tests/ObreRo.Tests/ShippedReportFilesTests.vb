@@ -15,9 +15,9 @@ Public Class ShippedReportFilesTests
             ' A copy an earlier test downloaded goes too, under the path as the program writes it.
             If IO.File.Exists(IO.Path.Combine(ObreRo.MainMdl.getLocalReportDirectory(), name)) Then IO.File.Delete(IO.Path.Combine(ObreRo.MainMdl.getLocalReportDirectory(), name))
         Next
-        ' The add-in folder is the program's fixed Windows path "C:\xllAddin", which Mono makes in the
-        ' working folder and then reads as another name; the test takes it as already there.
-        IO.Directory.CreateDirectory("C:\xllAddin")
+        ' So is the add-in folder an earlier run made (the program's "C:\xllAddin", a folder C:/xllAddin
+        ' under the working folder here), so that the add-ins are downloaded and unpacked too.
+        If IO.Directory.Exists("C:/xllAddin") Then IO.Directory.Delete("C:/xllAddin", True)
         Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'ExcelCopyFromShareFolder'")(0)
         Dim before As Object = setting("S_Value")
         Dim logged As List(Of String) = Nothing
