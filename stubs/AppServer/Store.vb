@@ -435,6 +435,24 @@ Public Module Store
         End Try
     End Function
 
+    ''' <summary>A process sequence table: each stored script of the process type takes the Sequence of its row
+    ''' sent, every other script of the type leaves the sequence (Sequence 0).</summary>
+    Public Sub SaveSequence(ByVal store As DataTable, ByVal sent As DataTable, ByVal processTypeID As String)
+        SyncLock store
+            For Each row As DataRow In store.Rows
+                If row.RowState = DataRowState.Deleted OrElse Not Same(row("RootScript"), processTypeID) Then Continue For
+                Dim match As DataRow = sent.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qScriptID"), row("qScriptID")))
+                row("Sequence") = If(match Is Nothing, 0, match("Sequence"))
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>A process sequence row's Sequence, 0 where none is stored.</summary>
+    Public Function SequenceOf(ByVal row As DataRow) As Integer
+        If IsDBNull(row("Sequence")) OrElse Convert.ToString(row("Sequence")) = "" Then Return 0
+        Return Convert.ToInt32(row("Sequence"))
+    End Function
+
     Private Sub CopyValues(ByVal source As DataRow, ByVal target As DataRow, ByVal version As DataRowVersion)
         For Each column As DataColumn In source.Table.Columns
             target(column.ColumnName) = ToType(source(column, version), target.Table.Columns(column.ColumnName).DataType)

@@ -479,20 +479,8 @@ Namespace Services
 
         ''' <summary>The scripts sent become the process type's sequence, in the order sent; its other scripts leave it.</summary>
         Public Function UpdateProcessSequenceSdf(ByVal DTS As DsProUTFFo.BoUTFProcessSequenceSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements IRadarUTFService.UpdateProcessSequenceSdf
-            Dim store As DataTable = Table("BoUTFProcessSequenceSdf")
-            SyncLock store
-                For Each row As DataRow In store.Rows
-                    If row.RowState = DataRowState.Deleted OrElse Not Same(row("RootScript"), ProcessTypeID) Then Continue For
-                    Dim sent As DataRow = DTS.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qScriptID"), row("qScriptID")))
-                    row("Sequence") = If(sent Is Nothing, 0, sent("Sequence"))
-                Next
-            End SyncLock
+            SaveSequence(Table("BoUTFProcessSequenceSdf"), DTS, ProcessTypeID)
             Return True
-        End Function
-
-        Private Shared Function SequenceOf(ByVal row As DataRow) As Integer
-            If IsDBNull(row("Sequence")) OrElse Convert.ToString(row("Sequence")) = "" Then Return 0
-            Return Convert.ToInt32(row("Sequence"))
         End Function
 
         Public Sub UpdateRSPSdf(ByVal DTRSPList As DsProUTFFo.aaUTFRSPSdfDataTable) Implements IRadarUTFService.UpdateRSPSdf

@@ -515,20 +515,8 @@ Namespace Services
         ''' <summary>The rows sent become the process type's whole sequence: each script sent takes its Sequence,
         ''' every other script of the process type leaves the sequence (Sequence 0).</summary>
         Public Function UpdateProcessSequenceSdf(ByVal DTS As DsProAgyBo._AgencyProcessSequenceSdfDataTable, ByVal ProcessTypeID As String) As Boolean Implements ISDFCPService.UpdateProcessSequenceSdf
-            Dim store As DataTable = Table("_AgencyProcessSequenceSdf")
-            SyncLock store
-                For Each row As DataRow In store.Rows
-                    If row.RowState = DataRowState.Deleted OrElse Not Same(row("RootScript"), ProcessTypeID) Then Continue For
-                    Dim sent As DataRow = DTS.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) r.RowState <> DataRowState.Deleted AndAlso Same(r("qScriptID"), row("qScriptID")))
-                    row("Sequence") = If(sent Is Nothing, 0, sent("Sequence"))
-                Next
-            End SyncLock
+            SaveSequence(Table("_AgencyProcessSequenceSdf"), DTS, ProcessTypeID)
             Return True
-        End Function
-
-        Private Shared Function SequenceOf(ByVal row As DataRow) As Integer
-            If IsDBNull(row("Sequence")) OrElse Convert.ToString(row("Sequence")) = "" Then Return 0
-            Return Convert.ToInt32(row("Sequence"))
         End Function
 
         Public Sub UpdateSettlementPayment(ByVal PaymentFile As DataTable) Implements ISDFCPService.UpdateSettlementPayment
