@@ -741,6 +741,73 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal("R", CStr(AppServer.Store.Table("BoLonApplicationSdf").Select("qLoanAccCode = 'LOANAP96'")(0)("Status")))
         Assert.Equal({"Action cancelled!", "Loan application account code LOANAP96 rejected."}, Messages.Where(Function(m) Not m.StartsWith("Are you sure")).ToArray())
     End Sub
+    ' Loan > Approval: the Approve button of a pending application's row, clicked in the grid, opens the
+    ' approval dialog on it; saved with its terms filled in, the application is approved (gone from the
+    ' pending list, listed in Edit Approval) and its loan master is stored for the loan's borrower and
+    ' currency, which the other loan screens read.
+    <Fact>
+    Public Sub LoanApplicationIsApproved()
+        SignIn()
+        Dim code As String = "LP" & DateTime.Now.ToString("HHmmssfff")
+        Dim apps As DataTable = AppServer.Store.Table("BoLonApplicationSdf")
+        Dim app As DataRow = apps.NewRow()
+        app.ItemArray = apps.Select("qLoanAccCode = 'LOANAP98'")(0).ItemArray
+        app("qLoanAccCode") = code
+        app("AppDate") = New Date(2026, 9, 22)
+        apps.Rows.Add(app)
+        Dim uc As New UcRLAppApproval
+        Dim pendingAfter As List(Of String) = Nothing
+        Dim approvedListed As List(Of String) = Nothing
+        Dim dialogCode As String = Nothing
+        OpenTab(uc, "Loan Approval", Sub()
+                                         uc.dtpAppStartDate.EditValue = New Date(2026, 9, 1)
+                                         uc.dtpAppEndDate.EditValue = New Date(2026, 9, 30)
+                                         uc.btnList.PerformClick()
+                                         WhenShown(Of FormRLAppApproval)(Sub(f)
+                                                                             dialogCode = f.txtLoanAccCode.Text
+                                                                             f.txtLoanName.Text = "Warehouse term loan"
+                                                                             f.txtLoanKind.Text = "Term"
+                                                                             f.txtLoanStructure.Text = "Bullet"
+                                                                             f.cmbLoanType.SelectedIndex = 1
+                                                                             f.cmbLoanNature.SelectedIndex = 0
+                                                                             f.cmbLoanCallable.SelectedIndex = 0
+                                                                             f.dtpFirstPymtDate.EditValue = New Date(2026, 10, 22)
+                                                                             f.dtpNextPymtDate.EditValue = New Date(2026, 10, 22)
+                                                                             f.dtpMaturityDate.EditValue = New Date(2031, 9, 22)
+                                                                             f.calcIntRate.Value = 0.05D
+                                                                             f.cmbIntType.SelectedIndex = 1
+                                                                             f.cmbPymtStructure.SelectedIndex = 2
+                                                                             f.cmbPymtFreq.SelectedIndex = 2
+                                                                             f.cmbIntCmpdFreq.SelectedIndex = 2
+                                                                             f.txtLoanTerm.Text = "60"
+                                                                             f.txtAmortisationPeriod.Text = "5"
+                                                                             f.calcPymtAmt.Value = 1870D
+                                                                             f.btnSave.PerformClick()
+                                                                         End Sub)
+                                         ' the Approve cell of the row, clicked as the user clicks it
+                                         Dim rows As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc.gcLoanApp), DataGridView)
+                                         Dim row As Integer = ListedIn(uc.gcLoanApp, "qLoanAccCode").IndexOf(code)
+                                         uc.gvLoanApp.FocusedRowHandle = row
+                                         Dim column As Integer = rows.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "Approve").Index
+                                         GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New DataGridViewCellMouseEventArgs(column, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+                                         pendingAfter = ListedIn(uc.gcLoanApp, "qLoanAccCode")
+                                         uc.rgMode.SelectedIndex = 1
+                                         uc.btnList.PerformClick()
+                                         approvedListed = ListedIn(uc.gcLoanApp, "qLoanAccCode")
+                                     End Sub)
+        Assert.Equal(code, dialogCode)
+        Assert.DoesNotContain(code, pendingAfter)
+        Assert.Contains(code, approvedListed)
+        Assert.Equal("A", CStr(apps.Select("qLoanAccCode = '" & code & "'")(0)("Status")))
+        Dim master As DataRow = Assert.Single(AppServer.Store.Table("BoLonApplicationMstSdf").Select("qLoanAccCode = '" & code & "'"))
+        Assert.Equal("Warehouse term loan", CStr(master("LoanName")))
+        Assert.Equal("M", CStr(master("PymtFreq")))
+        Assert.Equal(0.05D, CDec(master("IntRate")))
+        Assert.Equal(99000D, CDec(master("AuthorizedAmt")))
+        Assert.Equal("BORROW01", CStr(master("qBorrowerCode")))
+        Assert.Equal("MYR", CStr(master("qCurrencyCode")))
+        Assert.Contains(String.Format(MainMdl.MYLanguage.Str_LoanApproved, code), Messages)
+    End Sub
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
     ' lines do not add up to the principal is refused, one that does is saved line by line under a

@@ -64,7 +64,8 @@ Namespace Services
         End Function
 
         Public Function GetFreqSelectedIndex(ByVal CalcFreq As String) As Integer Implements IRadarLoanService.GetFreqSelectedIndex
-            Return 0
+            ' The position of the frequency's code in the frequency lists (D, W, M, Q, SA, A, N), -1 for none.
+            Return Array.IndexOf({"D", "W", "M", "Q", "SA", "A", "N"}, CalcFreq)
         End Function
 
         Public Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal arg3 As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable Implements IRadarLoanService.GetLoanAppByLoanAccCodeNAppDate
@@ -136,8 +137,17 @@ Namespace Services
         End Sub
 
         Public Function UpdateLonAppMst(ByVal LoanApp As DSProLonBo.BoLonApplicationSdfDataTable, ByVal LonAppMst As DSProLonBo.BoLonApplicationMstSdfDataTable) As Boolean Implements IRadarLoanService.UpdateLonAppMst
+            ' The application's status and its loan master; the master is the loan of the application's
+            ' borrower in its currency (what the loan transaction, schedule and aging screens read of it).
             Save(LoanApp)
             Save(LonAppMst)
+            For Each app As DSProLonBo.BoLonApplicationSdfRow In LoanApp.Rows
+                For Each master As DataRow In Table("BoLonApplicationMstSdf").Rows.Cast(Of DataRow)().Where(Function(r) Same(r("qLoanAccCode"), app.qLoanAccCode))
+                    master("qBorrowerCode") = app("qBorrowerCode")
+                    master("qCurrencyCode") = app("qCurrencyCode")
+                Next
+            Next
+            Table("BoLonApplicationMstSdf").AcceptChanges()
             Return True
         End Function
 

@@ -1396,6 +1396,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim bp As New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(button.Buttons(0))
                 button.RaiseButtonPressed(button, bp)
                 button.RaiseButtonClick(button, bp)
+                button.RaiseClick(button, EventArgs.Empty)
             End If
         End Sub
 
