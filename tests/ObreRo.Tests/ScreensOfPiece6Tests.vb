@@ -744,7 +744,7 @@ Public Class ScreensOfPiece6Tests
     ' Loan > Approval: the Approve button of a pending application's row, clicked in the grid, opens the
     ' approval dialog on it; saved with its terms filled in, the application is approved (gone from the
     ' pending list, listed in Edit Approval) and its loan master is stored for the loan's borrower and
-    ' currency, which the other loan screens read.
+    ' currency, which the other loan screens read; its Edit button opens the master's terms again.
     <Fact>
     Public Sub LoanApplicationIsApproved()
         SignIn()
@@ -759,6 +759,15 @@ Public Class ScreensOfPiece6Tests
         Dim pendingAfter As List(Of String) = Nothing
         Dim approvedListed As List(Of String) = Nothing
         Dim dialogCode As String = Nothing
+        Dim editedFreq As Integer = -1
+        ' the button cell of the application's row, clicked as the user clicks it
+        Dim clickCell As Action(Of String) = Sub(caption)
+                                                 Dim rows As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc.gcLoanApp), DataGridView)
+                                                 Dim row As Integer = ListedIn(uc.gcLoanApp, "qLoanAccCode").IndexOf(code)
+                                                 uc.gvLoanApp.FocusedRowHandle = row
+                                                 Dim column As Integer = rows.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso c.HeaderText = caption).Index
+                                                 GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New DataGridViewCellMouseEventArgs(column, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+                                             End Sub
         OpenTab(uc, "Loan Approval", Sub()
                                          uc.dtpAppStartDate.EditValue = New Date(2026, 9, 1)
                                          uc.dtpAppEndDate.EditValue = New Date(2026, 9, 30)
@@ -784,16 +793,17 @@ Public Class ScreensOfPiece6Tests
                                                                              f.calcPymtAmt.Value = 1870D
                                                                              f.btnSave.PerformClick()
                                                                          End Sub)
-                                         ' the Approve cell of the row, clicked as the user clicks it
-                                         Dim rows As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc.gcLoanApp), DataGridView)
-                                         Dim row As Integer = ListedIn(uc.gcLoanApp, "qLoanAccCode").IndexOf(code)
-                                         uc.gvLoanApp.FocusedRowHandle = row
-                                         Dim column As Integer = rows.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "Approve").Index
-                                         GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New DataGridViewCellMouseEventArgs(column, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+                                         clickCell("Approve")
                                          pendingAfter = ListedIn(uc.gcLoanApp, "qLoanAccCode")
                                          uc.rgMode.SelectedIndex = 1
                                          uc.btnList.PerformClick()
                                          approvedListed = ListedIn(uc.gcLoanApp, "qLoanAccCode")
+                                         WhenShown(Of FormRLAppApproval)(Sub(f)
+                                                                             editedFreq = f.cmbPymtFreq.SelectedIndex
+                                                                             f.calcPymtAmt.Value = 1900D
+                                                                             f.btnSave.PerformClick()
+                                                                         End Sub)
+                                         clickCell(MainMdl.MYLanguage.Col_Edit)
                                      End Sub)
         Assert.Equal(code, dialogCode)
         Assert.DoesNotContain(code, pendingAfter)
@@ -806,7 +816,10 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(99000D, CDec(master("AuthorizedAmt")))
         Assert.Equal("BORROW01", CStr(master("qBorrowerCode")))
         Assert.Equal("MYR", CStr(master("qCurrencyCode")))
-        Assert.Contains(String.Format(MainMdl.MYLanguage.Str_LoanApproved, code), Messages)
+        Assert.Equal(2, editedFreq)
+        Assert.Equal(1900D, CDec(master("PymtAmt")))
+        Assert.Equal("M", CStr(master("PymtFreq")))
+        Assert.Equal({String.Format(MainMdl.MYLanguage.Str_LoanApproved, code), "Record Saved"}, Messages.ToArray())
     End Sub
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
