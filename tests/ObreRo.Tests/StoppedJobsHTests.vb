@@ -4,28 +4,33 @@ Imports ObreRo
 Public Class StoppedJobsHTests
 
     ' PRIVATE BANKING > Bond Transaction, Order: the list holds the orders kept at OA or OK (a buy
-    ' order shows as Buy); picking one loads it, and Update saves it over the stored order.
+    ' order shows as Buy); closed with none picked it loads nothing; picking one loads it, and Update saves
+    ' it over the stored order.
     <Fact>
     Public Sub BondTransactionLoadsAnOrderPickedAndUpdatesIt()
         SignIn()
         Dim uc As New UcRBBondTransaction
         uc.set_Flag(True)
-        Dim listed As List(Of String) = Nothing, modes As List(Of String) = Nothing, loaded As Integer = -1, caption As String = ""
-        WhenShown(Of FormRBBndOrderTrans)(Sub(f)
-                                              Dim grid As DevExpress.XtraGrid.GridControl = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcBndUploadedTrn")
-                                              If grid.DataSource Is Nothing Then Throw New Exception("unbound: " & String.Join(" | ", Messages))
-                                              listed = ListedIn(grid, "qBndTrnID")
-                                              modes = ListedIn(grid, "TranMode")
-                                              Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                              view.FocusedRowHandle = listed.IndexOf("J39FBNDORD01")
-                                              view.SelectRow(view.FocusedRowHandle)
-                                              DoubleClickGrid(grid)
-                                          End Sub)
+        Dim listed As List(Of String) = Nothing, modes As List(Of String) = Nothing, loaded As Integer = -1, caption As String = "", cancelled As String = ""
         OpenTab(uc, "Bond Transaction Screen", Sub()
                                                    ' The screen opens on Buy with the sell grid its designer set; choosing Sell, then Buy shows the buy grid.
                                                    Dim mode As DevExpress.XtraEditors.ComboBoxEdit = Find(Of DevExpress.XtraEditors.ComboBoxEdit)(uc, "CmbBndTranMode")
                                                    mode.SelectedIndex = 1
                                                    mode.SelectedIndex = 0
+                                                   ' the list closed with none picked loads nothing
+                                                   WhenShown(Of FormRBBndOrderTrans)(Sub(f) f.Close())
+                                                   Press(uc, "btnBndOrder")
+                                                   cancelled = Find(Of Control)(uc, "btnBondSave").Text & "|" & String.Join(" | ", Messages)
+                                                   WhenShown(Of FormRBBndOrderTrans)(Sub(f)
+                                                                                         Dim grid As DevExpress.XtraGrid.GridControl = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcBndUploadedTrn")
+                                                                                         If grid.DataSource Is Nothing Then Throw New Exception("unbound: " & String.Join(" | ", Messages))
+                                                                                         listed = ListedIn(grid, "qBndTrnID")
+                                                                                         modes = ListedIn(grid, "TranMode")
+                                                                                         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                                                         view.FocusedRowHandle = listed.IndexOf("J39FBNDORD01")
+                                                                                         view.SelectRow(view.FocusedRowHandle)
+                                                                                         DoubleClickGrid(grid)
+                                                                                     End Sub)
                                                    Press(uc, "btnBndOrder")
                                                    Dim shown As DataTable = TryCast(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcBondPurchase").DataSource, DataTable)
                                                    If shown IsNot Nothing Then loaded = shown.Rows.Count
@@ -33,6 +38,7 @@ Public Class StoppedJobsHTests
                                                    Find(Of DevExpress.XtraEditors.MemoEdit)(uc, "MmEditRemark").Text = "Done at the client's price"
                                                    Press(uc, "btnBondSave")
                                                End Sub)
+        Assert.Equal("&Save|", cancelled)
         Assert.Contains("J39FBNDORD01", listed)
         Assert.DoesNotContain("BNDTRN01", listed)
         Assert.All(modes, Sub(m) Assert.Contains(m, {"Buy", "Sell"}))

@@ -143,9 +143,11 @@ Namespace Services
             ' The amounts and dates the order screen computes with come typed.
             Dim result As DataTable = Table("FoBndPositionTrn").Clone()
             For Each column As DataColumn In result.Columns
-                If {"FaceValue", "Proceed", "BookValue", "AccInt", "AccruedInt", "Price", "Yield", "OrderPriceMin", "OrderPriceMax", "OrderYield", "OrderWSPrice", "OrderWSYield"}.Contains(column.ColumnName) Then column.DataType = GetType(Double)
+                If {"FaceValue", "Proceed", "BookValue", "AccInt", "Price", "Yield", "OrderPriceMin", "OrderPriceMax", "OrderYield", "OrderWSPrice", "OrderWSYield"}.Contains(column.ColumnName) Then column.DataType = GetType(Double)
                 If {"TradeDate", "ValueDate", "LCD", "NCD", "MaturityDate"}.Contains(column.ColumnName) Then column.DataType = GetType(Date)
             Next
+            ' No AccruedInt: the order screen adds it to the order picked and takes a list without it as none picked.
+            If result.Columns.Contains("AccruedInt") Then result.Columns.Remove("AccruedInt")
             Filtered(result, "qTrnCode", arg1, "qStockCode", arg2, "qFundCode", arg3)
             For Each row As DataRow In result.Select()
                 If Not result.Columns.Contains("Uploaded") OrElse Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) OrElse Not result.Columns.Contains("qBndOrderID") OrElse If(Text(row("qBndOrderID")), "") = "" Then result.Rows.Remove(row)
