@@ -312,6 +312,8 @@ Public Class ScreensOfPiece9Tests
         Dim listed As DataTable = Nothing
         Dim relisted As DataTable = Nothing
         Dim afterDelete As DataTable = Nothing
+        Dim sources As String() = Nothing
+        Dim refusedEntry As String = Nothing
         Dim trnId As String = "CMD" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         OpenTab(UCComEntry, "Commission Entry Screen",
                 Sub()
@@ -337,15 +339,20 @@ Public Class ScreensOfPiece9Tests
                     Answers.Enqueue(DialogResult.Yes)
                     UCComEntry.GetType().GetMethod("DeleteButton_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(UCComEntry, {Nothing, Nothing})
                     afterDelete = CType(Find(Of DevExpress.XtraGrid.GridControl)(UCComEntry, "AgentMiscCommTrnGridControl").DataSource, DataTable)
-                    ' Add Record saves a new transaction, numbered by the server.
+                    ' Add Record saves a new transaction, numbered by the server; its sources are the ad hoc
+                    ' commission sources, and a transaction date left empty is refused by the form's checks.
                     WhenShown(Of ObreRo.FormRAGCommissionNewEntry)(Sub(entry)
-                                                                        Find(Of FendarenControls.FendarenLookUpEdit)(entry, "SourceCombox").EditValue = "ADHOC9"
+                                                                        Dim sourceCombo = Find(Of FendarenControls.FendarenLookUpEdit)(entry, "SourceCombox")
+                                                                        sources = CType(sourceCombo.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("AgentAttribute"))).ToArray()
+                                                                        sourceCombo.EditValue = "ADHOC9"
                                                                         Find(Of TextEdit)(entry, "ContractEdit").Text = trnId
-                                                                        Find(Of DateEdit)(entry, "TrnDateEdit").EditValue = New Date(2031, 3, 20)
                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(entry, "qAgentCodeCombox").EditValue = "AGT01"
                                                                         Find(Of TextEdit)(entry, "CommAmtEdit").Text = "12.5"
                                                                         Find(Of TextEdit)(entry, "MCommAmtEdit").Text = "12.5"
                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(entry, "CurrencyCombox").EditValue = "MYR"
+                                                                        Press(entry, "BtnSave")
+                                                                        refusedEntry = Messages.Last()
+                                                                        Find(Of DateEdit)(entry, "TrnDateEdit").EditValue = New Date(2031, 3, 20)
                                                                         Press(entry, "BtnSave")
                                                                     End Sub)
                     Find(Of ToolStrip)(UCComEntry, "ToolStrip").Items("AddRecordBtn").PerformClick()
@@ -360,8 +367,12 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal({"CM901", "CM902", trnId}, relisted.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())
         Assert.Contains("Selected row have been deleted.", Messages)
         Assert.Empty(AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = '" & trnId & "'"))
+        Assert.Equal(AppServer.Store.Table("_AgentAttributeSdf").Select("AgentAttributeCode = 'MiscCommSource'").Select(Function(r) CStr(r("AgentAttribute"))).ToArray(), sources)
+        Assert.Contains("ADHOC9", sources)
+        Assert.Equal("Please correct the errors before saving.", refusedEntry)
         Assert.Contains("New record added successfully.", Messages)
         Dim added As DataRow = AppServer.Store.Table("_AgentMiscCommTrn").Select("Contract = '" & trnId & "'").Single()
+        Assert.Equal(New Date(2031, 3, 20), CDate(AppServer.Store.ToType(added("TrnDate"), GetType(Date))))
         Assert.StartsWith("CM", CStr(added("TrnID")))
         Assert.Equal(1, AppServer.Store.Table("_AgentMiscCommTrn").Select("TrnID = '" & CStr(added("TrnID")) & "'").Length)
         Assert.Equal({"CM901", "CM902"}, afterDelete.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TrnID"))).OrderBy(Function(id) id).ToArray())

@@ -156,7 +156,8 @@ Namespace Services
         End Function
 
         Public Function GetAgentAttributeByAttributeCode(ByVal MiscCommSourceAttributeCode As String) As DsProAgyBo._AgentAttributeSdfDataTable Implements ISDFCPService.GetAgentAttributeByAttributeCode
-            Return Filtered(New DsProAgyBo._AgentAttributeSdfDataTable)
+            ' The attributes of the attribute code given (the ad hoc commission screens ask for their sources).
+            Return Filtered(New DsProAgyBo._AgentAttributeSdfDataTable, "AgentAttributeCode", MiscCommSourceAttributeCode)
         End Function
 
         Public Function GetAgentAttributeByAttributeCodeNAttribute(ByVal AttributeCode As String, ByVal Attribute As String) As DsProAgyBo._AgentAttributeSdfDataTable Implements ISDFCPService.GetAgentAttributeByAttributeCodeNAttribute

@@ -12,5 +12,32 @@ Namespace DevExpress.XtraEditors
         Public Property FormBorderEffect As FormBorderEffect
         Public Property AllowFormSkin As Boolean = True
         Public Property ShowMdiChildCaptionInParentTitle As Boolean
+
+        ' The suite's editors are selectable controls, so ValidateChildren raises their Validating. The
+        ' stand-in editors hand focus to their inner control and are not selectable themselves, which
+        ' Mono's ValidateChildren skips: they are validated here under the same constraints otherwise.
+        Public Overrides Function ValidateChildren(validationConstraints As ValidationConstraints) As Boolean
+            Dim valid As Boolean = MyBase.ValidateChildren(validationConstraints)
+            For Each edit As BaseEdit In Editors(Me, (validationConstraints And ValidationConstraints.ImmediateChildren) = 0)
+                If Not edit.CausesValidation Then Continue For
+                If (validationConstraints And ValidationConstraints.Enabled) <> 0 AndAlso Not edit.Enabled Then Continue For
+                If (validationConstraints And ValidationConstraints.Visible) <> 0 AndAlso Not edit.Visible Then Continue For
+                If (validationConstraints And ValidationConstraints.TabStop) <> 0 AndAlso Not edit.TabStop Then Continue For
+                If Not edit.DoValidate() Then valid = False
+            Next
+            Return valid
+        End Function
+
+        Private Shared Function Editors(root As Control, recurse As Boolean) As IEnumerable(Of BaseEdit)
+            Dim found As New List(Of BaseEdit)
+            For Each child As Control In root.Controls
+                If TypeOf child Is BaseEdit Then
+                    found.Add(DirectCast(child, BaseEdit))
+                ElseIf recurse Then
+                    found.AddRange(Editors(child, True))
+                End If
+            Next
+            Return found
+        End Function
     End Class
 End Namespace
