@@ -16,8 +16,11 @@ Namespace DevExpress.XtraEditors
         ' The suite's editors are selectable controls, so ValidateChildren raises their Validating. The
         ' stand-in editors hand focus to their inner control and are not selectable themselves, which
         ' Mono's ValidateChildren skips: they are validated here under the same constraints otherwise.
+        ' Mono's close asks ValidateChildren too, where a form of the suite checks only the control left,
+        ' so the editors are not asked while the form closes.
         Public Overrides Function ValidateChildren(validationConstraints As ValidationConstraints) As Boolean
             Dim valid As Boolean = MyBase.ValidateChildren(validationConstraints)
+            If m_closing Then Return valid
             For Each edit As BaseEdit In Editors(Me, (validationConstraints And ValidationConstraints.ImmediateChildren) = 0)
                 If Not edit.CausesValidation Then Continue For
                 If (validationConstraints And ValidationConstraints.Enabled) <> 0 AndAlso Not edit.Enabled Then Continue For
@@ -27,6 +30,18 @@ Namespace DevExpress.XtraEditors
             Next
             Return valid
         End Function
+
+        Private m_closing As Boolean
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_CLOSE As Integer = &H10
+            m_closing = m_closing OrElse m.Msg = WM_CLOSE
+            Try
+                MyBase.WndProc(m)
+            Finally
+                If m.Msg = WM_CLOSE Then m_closing = False
+            End Try
+        End Sub
 
         Private Shared Function Editors(root As Control, recurse As Boolean) As IEnumerable(Of BaseEdit)
             Dim found As New List(Of BaseEdit)
