@@ -1,4 +1,4 @@
-﻿Imports System.Reflection
+Imports System.Reflection
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
 Imports ObreRo

@@ -1,4 +1,4 @@
-﻿Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors
 Imports FendarenServiceRef
 
 ' The screens opened by the ribbon handlers of FormOnePortFolioMain.9.vb, each created as its handler

@@ -1,4 +1,4 @@
-﻿' Stand-in for the spGetAgentAssetClassByAgent table of the typed dataset DsProAgyBo (RS_SDFCP service reference).
+' Stand-in for the spGetAgentAssetClassByAgent table of the typed dataset DsProAgyBo (RS_SDFCP service reference).
 Namespace RS_SDFCP
     Partial Public Class DsProAgyBo
 

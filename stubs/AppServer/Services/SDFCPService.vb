@@ -1,4 +1,4 @@
-﻿' Stand-in for the application server's SDFCPService: answers from the in-memory store.
+' Stand-in for the application server's SDFCPService: answers from the in-memory store.
 Imports FendarenServiceRef.RS_SDFCP
 
 Namespace Services
