@@ -16,11 +16,12 @@ Namespace Services
                 Dim trnID As String = If(DTView.Columns.Contains("InstructionID") AndAlso Text(row("InstructionID")) <> "", Text(row("InstructionID")), "BNDTRN" & Table("FoBndPositionTrn").Rows.Count + 1)
                 Dim units As Double = If(DTView.Columns.Contains("AllocateUnit"), Num(row("AllocateUnit")), 0)
                 Dim cost As Double = If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100)
+                Dim accrued As Double = If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0)
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
                        "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", cost,
                        "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
                        "Uploaded", If(DTView.Columns.Contains("UpFlag"), Text(row("UpFlag")), ""), "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName,
-                       "qBndOrderID", trnID, "ParID", parID, "OrderUnitFaceValue", units, "Cost", cost, "BookValue", cost, "AccInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0), "AccruedInt", If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0),
+                       "qBndOrderID", trnID, "ParID", parID, "OrderUnitFaceValue", units, "Cost", cost, "BookValue", cost, "AccInt", accrued, "AccruedInt", accrued,
                        "OrderPriceMin", CalcPrice, "OrderYield", CalcBuyYield, "OrderWSPrice", CalcPrice2, "OrderWSYield", 0, "LCD", LCD, "NCD", NCD)
                 result.Merge(Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qBndTrnID", trnID))
             Next
@@ -43,18 +44,11 @@ Namespace Services
             Next
             If Not DTSelect.Columns.Contains("LimitFlag") Then DTSelect.Columns.Add("LimitFlag", GetType(Boolean))
             If Not DTSelect.Columns.Contains("qFundCode") Then Return
+            FillLimitRoom(DTSelect, BndStock)
             For Each row As DataRow In DTSelect.Rows
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
-                Dim hasRule As Boolean, ruleMax As Double
-                Dim room As Double = AvailableLimit(Text(row("qFundCode")), BndStock, 0, hasRule, ruleMax)
-                row("NAV") = LatestNav(Text(row("qFundCode")))
                 row("Veto") = "True"
                 row("VetoErr") = ""
-                row("MaxLimit") = room
-                row("MaxLimitAdj") = room
-                row("Threshold") = room
-                row("ExchangeRate") = 1
-                row("LimitFlag") = hasRule
                 If IsDBNull(row("Proceed")) Then row("Proceed") = 0
             Next
         End Sub

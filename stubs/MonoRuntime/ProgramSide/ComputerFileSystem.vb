@@ -1,6 +1,6 @@
 ' Stand-in side of the VB runtime's My.Computer.FileSystem under Mono, compiled into the program (linked
 ' from ObreRo.vbproj): the members the program calls, handed on to the runtime's FileSystemProxy with a
-' Windows path's backslashes turned into this system's separator (unchanged on Windows).
+' Windows path's backslashes turned into this system's separator as Directory does (unchanged on Windows).
 Imports System.Collections.ObjectModel
 Imports System.IO
 Imports Microsoft.VisualBasic.MyServices
@@ -14,20 +14,16 @@ Namespace My
             m_Proxy = proxy
         End Sub
 
-        Private Shared Function LocalPath(ByVal path As String) As String
-            Return If(path Is Nothing, Nothing, path.Replace("\"c, IO.Path.DirectorySeparatorChar))
-        End Function
-
         Public Function DirectoryExists(ByVal directory As String) As Boolean
-            Return m_Proxy.DirectoryExists(LocalPath(directory))
+            Return m_Proxy.DirectoryExists(Global.ObreRo.Directory.LocalPath(directory))
         End Function
 
         Public Function GetFiles(ByVal directory As String) As ReadOnlyCollection(Of String)
-            Return m_Proxy.GetFiles(LocalPath(directory))
+            Return m_Proxy.GetFiles(Global.ObreRo.Directory.LocalPath(directory))
         End Function
 
         Public Sub MoveFile(ByVal sourceFileName As String, ByVal destinationFileName As String, ByVal overwrite As Boolean)
-            m_Proxy.MoveFile(LocalPath(sourceFileName), LocalPath(destinationFileName), overwrite)
+            m_Proxy.MoveFile(Global.ObreRo.Directory.LocalPath(sourceFileName), Global.ObreRo.Directory.LocalPath(destinationFileName), overwrite)
         End Sub
 
     End Class

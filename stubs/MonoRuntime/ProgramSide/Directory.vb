@@ -22,7 +22,8 @@ Friend NotInheritable Class Directory
         Return System.IO.Directory.GetFiles(LocalPath(path), searchPattern, searchOption)
     End Function
 
-    Private Shared Function LocalPath(ByVal path As String) As String
+    ''' <summary>The path with a Windows path's backslashes turned into this system's separator.</summary>
+    Friend Shared Function LocalPath(ByVal path As String) As String
         Return If(path Is Nothing, Nothing, path.Replace("\"c, System.IO.Path.DirectorySeparatorChar))
     End Function
 
