@@ -314,6 +314,12 @@ Public Module Store
         Dim kinds As MatchCollection = Regex.Matches(name, joinWord, RegexOptions.IgnoreCase)
         ' The table function listing a company's funds reads the fund table (the sample funds carry no company).
         If Regex.IsMatch(name, "^(dbo\.)?fn_GetFundListByCompany\('[^']*'\)$", RegexOptions.IgnoreCase) Then Return Table("aaAAAFundSdf")
+        ' A derived table joining selects with UNION is run in the SQL engine: the reading below takes its
+        ' first select alone.
+        If Regex.IsMatch(name, "^\(\s*select\s.*\sunion\s.*\)\s*(?:as\s+)?\w+$", RegexOptions.IgnoreCase Or RegexOptions.Singleline) Then
+            Dim ran As DataSet = SqlEngine.Run("SELECT * FROM " & name)
+            Return If(ran.Tables.Count > 0, ran.Tables(0), New DataTable())
+        End If
         ' A derived table, (SELECT [DISTINCT] columns FROM tables [WHERE condition]) AS name, reads its
         ' tables (joined; word aliases read as letters), keeps the rows the condition holds for (ignored
         ' where it cannot be read) and with DISTINCT each set of its columns once.

@@ -127,6 +127,8 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal("No", CStr(listed.Select("qManagerCode = 'MANAGE01'")(0)("FileExist")))
     End Sub
 
+    ' ANALYTIC > Fund Analytics opens; Bond Analytic shows a fund's index benchmark and, refreshed on a
+    ' benchmark, lists the fund's bonds and their holding period returns.
     <Fact>
     Public Sub FundAndBondAnalyticsOpen()
         SignIn()
@@ -134,8 +136,25 @@ Public Class ScreensOfPiece7Tests
         OpenTab(fund, "Fund Analytics", Sub() Application.DoEvents())
         Assert.Empty(Messages)
         Dim bond As New ObreRo.UcRPBondAnalytics
-        OpenTab(bond, "Bond Analytics", Sub() Application.DoEvents())
+        Dim benchmark As String = Nothing, bonds As List(Of String) = Nothing, returns As DataTable = Nothing
+        OpenTab(bond, "Bond Analytics", Sub()
+                                            Application.DoEvents()
+                                            Dim fundCode = Find(Of FendarenControls.FendarenLookUpEdit)(bond, "cmbFundCode")
+                                            fundCode.SetMyValue("FUND02")
+                                            GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fundCode, {EventArgs.Empty})
+                                            benchmark = Find(Of Control)(bond, "lblBenchmarkDesc").Text
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(bond, "cmbBenchmarkCode").SetMyValue("BENCHM01")
+                                            Find(Of DevExpress.XtraEditors.DateEdit)(bond, "dtpStartDate").DateTime = New Date(2026, 6, 30)
+                                            Find(Of DevExpress.XtraEditors.DateEdit)(bond, "dtpEndDate").DateTime = New Date(2026, 12, 14)
+                                            Press(bond, "btnRefresh")
+                                            bonds = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBondSim"), "qStockCode")
+                                            returns = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBHR").DataSource, DataTable)
+                                        End Sub)
         Assert.Empty(Messages)
+        Assert.Equal("INDEXB02", benchmark)
+        Assert.Equal({"MGS2030", "GII2031"}, bonds.ToArray())
+        ' 3 months: the two bonds' returns weighted by their share of NAV, annualised.
+        Assert.Equal(0.037, CDbl(returns.Select("BHRItems = 'Fund'")(0)("BHRM3")), 3)
     End Sub
 
     ' PORTFOLIO > GST Client Wizard: New without a client code saves nothing and keeps the wizard
@@ -362,23 +381,30 @@ Public Class ScreensOfPiece7Tests
         Assert.Single(StoreRows("ImpRatio", "qFundCode = 'FUND04' AND qStockCode = '1155'"))
     End Sub
 
-    ' SBL > SBL Holding View: opens on all funds and securities; a fund, then a security picked
-    ' narrows the holdings listed; back to all funds lists the security's holders.
+    ' SBL > SBL Holding View: opens on all funds and securities; the holdings of the date picked are
+    ' listed (none on a day with none), with their cost and market value; a fund, then a security
+    ' picked narrows the holdings listed; back to all funds lists the security's holders.
     <Fact>
     Public Sub SblHoldingViewListsTheHoldingsOfTheChosenFundAndSecurity()
         SignIn()
         Dim _uc As New ObreRo.UcRSBLHoldingView
         Dim all As List(Of String) = Nothing, ofFund As List(Of String) = Nothing, ofFundAndStock As List(Of String) = Nothing, ofStock As List(Of String) = Nothing
         Dim approved As List(Of String) = Nothing
-        Dim available As Decimal = 0
+        Dim available As Decimal = 0, otherDay As List(Of String) = Nothing, cost As Object = Nothing, marketValue As Object = Nothing
         OpenTab(_uc, "SBL Holding View", Sub()
                                              Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridData")
                                              Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode")
                                              Dim stock = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbSecCode")
+                                             Dim day = Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "DtDate")
+                                             day.DateTime = New Date(2026, 11, 2)
+                                             otherDay = ListedIn(grid, "qFundCode")
+                                             day.DateTime = New Date(2026, 12, 14)
                                              all = ListedIn(grid, "qFundCode")
                                              fund.SetMyValue("FUND01")
                                              ofFund = ListedIn(grid, "qStockCode")
                                              available = CDec(CType(grid.DataSource, DataTable).Rows(0)("AvailableForLend"))
+                                             cost = CType(grid.DataSource, DataTable).Rows(0)("CostFC")
+                                             marketValue = CType(grid.DataSource, DataTable).Rows(0)("MarketValueFC")
                                              PickFromList(_uc, "cmbSecCode", "5347")
                                              approved = CType(stock.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("VS_StockCode"))).ToList()
                                              ofFundAndStock = ListedIn(grid, "qStockCode")
@@ -386,14 +412,17 @@ Public Class ScreensOfPiece7Tests
                                              ofStock = ListedIn(grid, "qFundCode")
                                          End Sub)
         Assert.Empty(Messages)
+        Assert.Empty(otherDay)
         Assert.Contains("FUND01", all)
         Assert.Contains("FUND02", all)
         Assert.Equal({"1155"}, ofFund)
         Assert.Equal(150000D, available)
+        Assert.Equal(1750000D, CDec(cost))
+        Assert.Equal(1820000D, CDec(marketValue))
         Assert.Empty(ofFundAndStock)
         Assert.Equal({"FUND02"}, ofStock)
-        ' The securities approved for lending, after the ALL row.
-        Assert.Equal({"ALL", "1155", "4707", "5347"}, approved)
+        ' The securities approved for lending, after the ALL row (others a test adds come after them).
+        Assert.Equal({"ALL", "1155", "4707", "5347", "6888"}, approved.Take(5).ToArray())
     End Sub
 
     ' DERIVATIVE > Currency Forward / Linked Note / Dual Currency Investment and FOREX > Forex
@@ -511,27 +540,32 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal(0.0, CDbl(result("RealisedFX")))
     End Sub
 
-    ' SBL > Recall | Return Transaction: a security picked lists its lent parcels with the units left;
-    ' a recall unit that differs from the quantities keyed in the grid is refused; matching ones,
-    ' confirmed, are sent and the screen starts again.
+    ' SBL > Recall | Return Transaction: the security look-up lists the securities approved for lending;
+    ' one picked lists its lent parcels with their lending agency and the units left; a recall unit
+    ' that differs from the quantities keyed in the grid is refused; matching ones, confirmed, are sent
+    ' and the screen starts again.
     <Fact>
     Public Sub RecallListsTheParcelsOfASecurityAndChecksTheTotal()
         SignIn()
         Dim stock As String = "R7" & Guid.NewGuid().ToString("N").Substring(0, 6)
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-1", "ParcelID", stock & "P1", "qFundCode", "FUND01", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-10000")
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-2", "ParcelID", stock & "P2", "qFundCode", "FUND02", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-5000")
+        AppServer.Store.Insert("v_SBLApprovedList", "VS_StockCode", stock, "StockName", "Recall Sample Berhad")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-1", "ParcelID", stock & "P1", "qFundCode", "FUND01", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-10000", "qCPCode", "CLA01")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-2", "ParcelID", stock & "P2", "qFundCode", "FUND02", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-5000", "qCPCode", "CLA02")
         ' The stock's equity holding and an SBL position with no parcel are no lendings to recall.
         AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-3", "ParcelID", stock & "P3", "qFundCode", "FUND01", "qStockCode", stock, "qProductType", "EQT", "UnitFaceValue", "30000")
         AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-4", "qFundCode", "FUND03", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-2000")
         Dim _uc As New ObreRo.UcRSBLRecallTransaction
         Dim parcels As List(Of String) = Nothing, units As List(Of String) = Nothing, refused As String() = Nothing, cleared As Boolean = False
+        Dim securities As List(Of String) = Nothing, agencies As List(Of String) = Nothing
         OpenTab(_uc, "Recall | Return Transaction", Sub()
                                                         Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTran")
                                                         Dim sec = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbSecCode")
-                                                        sec.SetMyValue(stock)
+                                                        PickFromList(_uc, "CmbSecCode", stock, DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
+                                                        securities = CType(sec.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("VS_StockCode"))).ToList()
                                                         GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sec, {EventArgs.Empty})
                                                         parcels = ListedIn(grid, "ParcelID")
                                                         units = ListedIn(grid, "UnitFaceValue")
+                                                        agencies = ListedIn(grid, "CPName")
                                                         Dim rows = CType(grid.DataSource, DataTable).Rows
                                                         rows(0)("RecallQty") = 3000
                                                         Find(Of DevExpress.XtraEditors.TextEdit)(_uc, "TxtRecallUnit").Text = "4000"
@@ -546,6 +580,9 @@ Public Class ScreensOfPiece7Tests
                                                     End Sub)
         Assert.Equal({stock & "P1", stock & "P2"}, parcels)
         Assert.Equal({10000.0, 5000.0}, units.Select(Function(u) CDbl(u)).ToArray())
+        Assert.Equal({"Omega Lending Agency", "Sigma Securities Lending"}, agencies.ToArray())
+        Assert.Contains(stock, securities)
+        Assert.DoesNotContain("5225", securities)
         Assert.Equal({"Total Recall Quantity doesn't Match with the Grid"}, refused)
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_SaveSuccessfully, Messages)
         Assert.True(cleared)

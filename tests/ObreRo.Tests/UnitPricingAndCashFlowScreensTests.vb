@@ -47,13 +47,15 @@ Public Class UnitPricingAndCashFlowScreensTests
     End Sub
 
     ' UNIT PRICING > U.P. Input Limit: Search lists the limits of the business date it opens on; Input
-    ' opens the limit entry; without a fund it is refused and stays open, with one the limit row is saved.
+    ' opens the limit entry, whose fund look-up lists the unit trust funds; without a fund it is refused
+    ' and stays open, with one the limit row is saved. FUND01's limit of 14 Dec 2026, edited from the
+    ' list, is saved in its place.
     <Fact>
     Public Sub UnitInputLimitIsSavedFromTheInputDialog()
         SignIn()
         Dim UC As New ObreRo.UcRUPUnitInputLimit
         Dim stayedOpen As Boolean = False
-        Dim listedOnOpening As List(Of String) = Nothing
+        Dim listedOnOpening As List(Of String) = Nothing, funds As List(Of String) = Nothing, afterEdit As List(Of String) = Nothing
         ' The sample limit of FUND05 is put on the business date (the clock's date) for this run.
         Dim limit As DataRow = AppServer.Store.Table("BoAAAUPricingInputTrnLimit").Select("qFundCode = 'FUND05'")(0)
         Dim sampleDate As Object = limit("qValDate")
@@ -68,12 +70,24 @@ Public Class UnitPricingAndCashFlowScreensTests
                                                                                                       Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsCreated").EditValue = 1000
                                                                                                       Press(f, "BtnOk")
                                                                                                       stayedOpen = f.Visible
+                                                                                                      Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFund")
+                                                                                                      fund.PerformClick(fund.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
+                                                                                                      fund.ClosePopup()
+                                                                                                      funds = CType(fund.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).ToList()
                                                                                                       Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFund").SetMyValue("FUND02")
                                                                                                       Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditDollarCreated").EditValue = 1250
                                                                                                       Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsRedeem").EditValue = 400
                                                                                                       Press(f, "BtnOk")
                                                                                                   End Sub)
                                                  Press(UC, "BtnInput")
+                                                 UC.dtValueDate.DateTime = New Date(2026, 12, 14)
+                                                 Press(UC, "BtnSearch")
+                                                 WhenShown(Of ObreRo.FormUnitPricingUnitInputRec)(Sub(f)
+                                                                                                      Find(Of DevExpress.XtraEditors.BaseEdit)(f, "CalcEditUnitsCreated").EditValue = 160000
+                                                                                                      Press(f, "BtnOk")
+                                                                                                  End Sub)
+                                                 DoubleClickGrid(UC.GridUPInput)
+                                                 afterEdit = ListedIn(UC.GridUPInput, "qFundCode")
                                              End Sub)
         Finally
             limit("qValDate") = sampleDate
@@ -85,6 +99,12 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal(1000D, CDec(saved("UnitsCreated")))
         Assert.Equal(1250D, CDec(saved("DollarCreated")))
         Assert.Equal(400D, CDec(saved("UnitsRedeem")))
+        Assert.Contains("FUND04", funds)
+        Assert.DoesNotContain("FUND01", funds)
+        Assert.Equal({"FUND01"}, afterEdit.ToArray())
+        Dim edited As DataRow = StoreRow("BoAAAUPricingInputTrnLimit", "qFundCode = 'FUND01' AND qValDate = '2026-12-14T00:00:00'")
+        Assert.Equal(160000D, CDec(edited("UnitsCreated")))
+        Assert.Equal(185175D, CDec(edited("DollarCreated")))
     End Sub
 
     ' CASH > Settled Maturity Adjustment: Download lists the settled maturities of the trade date as

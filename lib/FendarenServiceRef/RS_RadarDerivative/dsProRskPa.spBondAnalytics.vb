@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of spBondAnalyticsRow)
 
             Public Sub New()
-                MyBase.New("spBondAnalytics", "AccruedInterest", GetType(Decimal), "BHRM12", GetType(Decimal), "BHRM24", GetType(Decimal), "BHRM3", GetType(Decimal), "BHRM36", GetType(Decimal), "BHRM6", GetType(Decimal), "BHRM9", GetType(Decimal), "CleanMVFC", GetType(Double), "Convexity", GetType(Decimal), "CountryName", GetType(String), "Coupon", GetType(Int32), "ExcelBasis", GetType(String), "ExchgRate", GetType(Decimal), "Frequency", GetType(String), "IssuerGrpName", GetType(String), "IssuerName", GetType(String), "KLSESectorName", GetType(String), "LCD", GetType(DateTime), "MarketValueFC", GetType(Decimal), "MaturityDate", GetType(DateTime), "MDuration", GetType(Decimal), "MTenorM12", GetType(Decimal), "MTenorM24", GetType(Decimal), "MTenorM3", GetType(Decimal), "MTenorM36", GetType(Decimal), "MTenorM6", GetType(Decimal), "MTenorM9", GetType(Decimal), "NAV", GetType(Decimal), "NCD", GetType(DateTime), "PercMVNAV", GetType(Decimal), "PriceCurr", GetType(String), "ProjPrice", GetType(Decimal), "ProjPriceM12", GetType(Decimal), "ProjPriceM24", GetType(Decimal), "ProjPriceM3", GetType(Decimal), "ProjPriceM36", GetType(Decimal), "ProjPriceM6", GetType(Decimal), "ProjPriceM9", GetType(Decimal), "PurchaseYTM", GetType(Decimal), "PVBP", GetType(String), "qAssetClass", GetType(String), "qMasterID", GetType(String), "qProductType", GetType(String), "qRank", GetType(String), "qStockCode", GetType(String), "Rating", GetType(String), "RatingAgency", GetType(String), "StockCurrency", GetType(String), "StockDesc", GetType(String), "StockName", GetType(String), "T1", GetType(Decimal), "Tenor", GetType(Decimal), "ValueYTM", GetType(Decimal), "YieldSpread", GetType(Int32), "YieldSpreadM12", GetType(Decimal), "YieldSpreadM24", GetType(Decimal), "YieldSpreadM3", GetType(Decimal), "YieldSpreadM36", GetType(Decimal), "YieldSpreadM6", GetType(Decimal), "YieldSpreadM9", GetType(Decimal), "ChkT1", GetType(String), "ChkT2", GetType(String), "CleanMVDiff", GetType(String), "CurrentMV", GetType(String), "Flag", GetType(String), "PercNewInv", GetType(String), "ProjCleanMVFC", GetType(Decimal), "T1UFVChg", GetType(String), "T2", GetType(Decimal), "T2UFVChg", GetType(String), "UGL", GetType(String), "UnitFaceValue", GetType(Decimal))
+                MyBase.New("spBondAnalytics", "AccruedInterest", GetType(Decimal), "BHRM12", GetType(Decimal), "BHRM24", GetType(Decimal), "BHRM3", GetType(Decimal), "BHRM36", GetType(Decimal), "BHRM6", GetType(Decimal), "BHRM9", GetType(Decimal), "CleanMVFC", GetType(Double), "Convexity", GetType(Decimal), "CountryName", GetType(String), "Coupon", GetType(Decimal), "ExcelBasis", GetType(String), "ExchgRate", GetType(Decimal), "Frequency", GetType(String), "IssuerGrpName", GetType(String), "IssuerName", GetType(String), "KLSESectorName", GetType(String), "LCD", GetType(DateTime), "MarketValueFC", GetType(Decimal), "MaturityDate", GetType(DateTime), "MDuration", GetType(Decimal), "MTenorM12", GetType(Decimal), "MTenorM24", GetType(Decimal), "MTenorM3", GetType(Decimal), "MTenorM36", GetType(Decimal), "MTenorM6", GetType(Decimal), "MTenorM9", GetType(Decimal), "NAV", GetType(Decimal), "NCD", GetType(DateTime), "PercMVNAV", GetType(Decimal), "PriceCurr", GetType(Decimal), "ProjPrice", GetType(Decimal), "ProjPriceM12", GetType(Decimal), "ProjPriceM24", GetType(Decimal), "ProjPriceM3", GetType(Decimal), "ProjPriceM36", GetType(Decimal), "ProjPriceM6", GetType(Decimal), "ProjPriceM9", GetType(Decimal), "PurchaseYTM", GetType(Decimal), "PVBP", GetType(Decimal), "qAssetClass", GetType(String), "qMasterID", GetType(String), "qProductType", GetType(String), "qRank", GetType(String), "qStockCode", GetType(String), "Rating", GetType(String), "RatingAgency", GetType(String), "StockCurrency", GetType(String), "StockDesc", GetType(String), "StockName", GetType(String), "T1", GetType(Decimal), "Tenor", GetType(Decimal), "ValueYTM", GetType(Decimal), "YieldSpread", GetType(Decimal), "YieldSpreadM12", GetType(Decimal), "YieldSpreadM24", GetType(Decimal), "YieldSpreadM3", GetType(Decimal), "YieldSpreadM36", GetType(Decimal), "YieldSpreadM6", GetType(Decimal), "YieldSpreadM9", GetType(Decimal), "ChkT2", GetType(Boolean), "T2", GetType(Decimal), "T2UFVChg", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "AmortAccreation", GetType(Decimal), "HistoryDate", GetType(DateTime), "Unrealised", GetType(Decimal))
             End Sub
 
             Public Function NewspBondAnalyticsRow() As spBondAnalyticsRow
@@ -111,11 +111,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property Coupon As Integer
+            Public Property Coupon As Decimal
                 Get
-                    Return GetValue(Of Integer)("Coupon")
+                    Return GetValue(Of Decimal)("Coupon")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("Coupon") = value
                 End Set
             End Property
@@ -291,11 +291,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property PriceCurr As String
+            Public Property PriceCurr As Decimal
                 Get
-                    Return GetValue(Of String)("PriceCurr")
+                    Return GetValue(Of Decimal)("PriceCurr")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("PriceCurr") = value
                 End Set
             End Property
@@ -372,11 +372,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property PVBP As String
+            Public Property PVBP As Decimal
                 Get
-                    Return GetValue(Of String)("PVBP")
+                    Return GetValue(Of Decimal)("PVBP")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("PVBP") = value
                 End Set
             End Property
@@ -498,11 +498,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property YieldSpread As Integer
+            Public Property YieldSpread As Decimal
                 Get
-                    Return GetValue(Of Integer)("YieldSpread")
+                    Return GetValue(Of Decimal)("YieldSpread")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("YieldSpread") = value
                 End Set
             End Property

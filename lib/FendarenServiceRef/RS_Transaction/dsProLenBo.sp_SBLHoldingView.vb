@@ -6,7 +6,7 @@ Namespace RS_Transaction
             Inherits FendarenDataTable(Of sp_SBLHoldingViewRow)
 
             Public Sub New()
-                MyBase.New("sp_SBLHoldingView", "AvailableForLend", GetType(String), "AverageCost", GetType(Decimal), "CostFC", GetType(String), "LendingOut", GetType(String), "Limit_MAX", GetType(String), "MarketValueFC", GetType(String), "PriceCurr", GetType(String), "RulesAllowed", GetType(String), "StockName", GetType(String), "UnitFaceValue", GetType(Decimal), "UnrealisedGainsStock", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("sp_SBLHoldingView", "AvailableForLend", GetType(String), "AverageCost", GetType(Decimal), "CostFC", GetType(Decimal), "LendingOut", GetType(String), "Limit_MAX", GetType(String), "MarketValueFC", GetType(Decimal), "PriceCurr", GetType(Decimal), "RulesAllowed", GetType(String), "StockName", GetType(String), "UnitFaceValue", GetType(Decimal), "UnrealisedGainsStock", GetType(Decimal), "qFundCode", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function Newsp_SBLHoldingViewRow() As sp_SBLHoldingViewRow

@@ -132,7 +132,8 @@ Namespace Services
         End Function
 
         Public Function GetCLAByParcelID(ByVal ParcelID As String) As String Implements ITransactionService.GetCLAByParcelID
-            Return ""
+            ' The name of the lending agency the parcel was lent through (the counterparty of its SBL position).
+            Return Desc("CPName", "aaAAACounterPartySdf", "qCPCode", Desc("qCPCode", "BoAAAPositionMstHst", "ParcelID", ParcelID, "AND qProductType = 'SBL'"))
         End Function
 
         Public Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal arg5 As Integer) As DsProGenBo.sp_ClientViewListingDataTable Implements ITransactionService.GetClientViewListing
@@ -254,7 +255,17 @@ Namespace Services
         End Function
 
         Public Function GetSBLHoldingView(ByVal DtDate As Date, ByVal FundCode As String, ByVal SecCode As String) As dsProLenBo.sp_SBLHoldingViewDataTable Implements ITransactionService.GetSBLHoldingView
-            Return ListRows(New dsProLenBo.sp_SBLHoldingViewDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(SecCode))
+            ' The holdings of that day; each one's cost and market value are its units at its average cost and
+            ' at the market price, the unrealised gain or loss their difference.
+            Dim result As dsProLenBo.sp_SBLHoldingViewDataTable = ListRows(New dsProLenBo.sp_SBLHoldingViewDataTable, "HistoryDate", DtDate.Date, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(SecCode))
+            For Each row As DataRow In result.Rows
+                If IsDBNull(row("UnitFaceValue")) Then Continue For
+                If IsDBNull(row("CostFC")) AndAlso Not IsDBNull(row("AverageCost")) Then row("CostFC") = CDec(row("UnitFaceValue")) * CDec(row("AverageCost"))
+                If IsDBNull(row("MarketValueFC")) AndAlso Not IsDBNull(row("PriceCurr")) Then row("MarketValueFC") = CDec(row("UnitFaceValue")) * CDec(row("PriceCurr"))
+                If IsDBNull(row("UnrealisedGainsStock")) AndAlso Not IsDBNull(row("CostFC")) AndAlso Not IsDBNull(row("MarketValueFC")) Then row("UnrealisedGainsStock") = CDec(row("MarketValueFC")) - CDec(row("CostFC"))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetSBLTotalMaturedUnitByMasterID(ByVal MasterID As String) As Decimal Implements ITransactionService.GetSBLTotalMaturedUnitByMasterID

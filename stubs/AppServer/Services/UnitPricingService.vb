@@ -171,7 +171,7 @@ Namespace Services
         End Function
 
         Public Function GetUnitPricingFundByDate(ByVal ValDate As Date, ByVal Currency As String, ByVal Cycle As Integer, ByVal CloseFlagList As String, ByVal LastPrice As Integer, ByVal Foreign As String, ByVal UTFlag As String) As DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable Implements IUnitPricingService.GetUnitPricingFundByDate
-            Return WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable, "qValDate", ValDate.Date, "qCurrencyCode", AllOr(Currency))
+            Return WithFundNameAndLastDate(WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable, "qValDate", ValDate.Date, "qCurrencyCode", AllOr(Currency)), ValDate)
         End Function
 
         Public Function GetUnitPricingInputTrnByDate(ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingInputTrnDataTable Implements IUnitPricingService.GetUnitPricingInputTrnByDate
@@ -199,10 +199,12 @@ Namespace Services
         End Function
 
         Public Function GetUnitPricingTrnByCompanyByState(ByVal qFundCode As String, ByVal CloseFlag As String, ByVal IsCompany As Boolean, ByVal ValDate As Date, ByVal Cycle As Integer, ByVal Foreign As String, ByVal StateList As String, ByVal UTFlag As String) As DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable Implements IUnitPricingService.GetUnitPricingTrnByCompanyByState
-            Dim result As DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable = WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable, "qFundCode", AllOr(qFundCode), "qValDate", ValDate.Date)
-            ' LastValDate: the fund's latest pricing date before this one (none: the date itself).
+            Return WithFundNameAndLastDate(WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable, "qFundCode", AllOr(qFundCode), "qValDate", ValDate.Date), ValDate)
+        End Function
+
+        ''' <summary>The pricing rows with each fund's name (FundName) and its latest pricing date before this one (LastValDate; none: the date itself).</summary>
+        Private Shared Function WithFundNameAndLastDate(Of T As DataTable)(ByVal result As T, ByVal ValDate As Date) As T
             If Not result.Columns.Contains("LastValDate") Then result.Columns.Add("LastValDate", GetType(Date))
-            ' FundName: the fund's name.
             If Not result.Columns.Contains("FundName") Then result.Columns.Add("FundName", GetType(String))
             For Each row As DataRow In result.Rows
                 Dim earlier = PlainRows("BoAAAUPricingTrn", "qFundCode", row("qFundCode")).Rows.Cast(Of DataRow).Select(Function(r) CDate(ToType(r("qValDate"), GetType(Date)))).Where(Function(d) d < ValDate.Date)
@@ -307,6 +309,10 @@ Namespace Services
         End Function
 
         Public Function UpdateUnitPricingInputTrnLimit(ByVal dt As DsProGenUp.BoAAAUPricingInputTrnLimitDataTable) As String Implements IUnitPricingService.UpdateUnitPricingInputTrnLimit
+            ' A fund's limit of a value date sent again (the input form sends an edit as a new row) replaces the one stored.
+            For Each row As DsProGenUp.BoAAAUPricingInputTrnLimitRow In dt
+                If row.RowState = DataRowState.Added Then Delete("BoAAAUPricingInputTrnLimit", "qFundCode", row.qFundCode, "qValDate", row.qValDate.Date)
+            Next
             Return Save(dt) & " unit pricing input limit row(s) saved."
         End Function
 
