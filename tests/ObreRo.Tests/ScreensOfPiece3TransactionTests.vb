@@ -340,7 +340,7 @@ Public Class ScreensOfPiece3TransactionTests
     End Sub
 
     <Fact>
-    Public Sub SimpleSettlementListsTheUnsettledTradesAndSettlesTheOneTickedOnceAPaymentModeIsChosen()
+    Public Sub SimpleSettlementListsTheUnsettledTradesSettlesTheOneTickedOnceAPaymentModeIsChosenAndReversesIt()
         SignIn()
         Dim oUC As New UcRPSimpleSettlement
         Dim eodDone As DataRow = StoreRows("_Setting").First(Function(r) Convert.ToString(r("S_Name")) = "EODCompleted_OP_UW")
@@ -364,11 +364,27 @@ Public Class ScreensOfPiece3TransactionTests
                                                      Assert.Contains(StoreRows("pv_BoAAAPositionTrnSelectUnSettleTrn"), Function(r) Convert.ToString(r("qEventTrxID")) = "STLH19C02")
 
                                                      Pick(oUC, "cmbPayMode", "PAYMEN01")
+                                                     Find(Of TextEdit)(oUC, "lstRemarks").Text = "Settled in full"
                                                      Press(oUC, "btnSaveSett")
                                                      Assert.Contains(String.Format(MYLanguage.Str_TotalSettledRecords, 1), Messages)
                                                      ' Listed again, the settled trade is gone and the other stays.
                                                      Assert.DoesNotContain("STLH19C02", ListedIn(grid, "qEventTrxID"))
                                                      Assert.Contains("STLH19C01", ListedIn(grid, "qEventTrxID"))
+
+                                                     ' Reverse lists the sample settlements and the one stored, with the payment mode,
+                                                     ' accounting date and remarks sent; reversed, it leaves the list.
+                                                     Find(Of ComboBoxEdit)(oUC, "CmbAction").SelectedIndex = 1
+                                                     Press(oUC, "btnListTran")
+                                                     Assert.Contains("SET0001", ListedIn(grid, "qSettleID"))
+                                                     Dim settlement As DataRow = CType(grid.DataSource, DataTable).Select("qEventTrxID = 'STLH19C02'").Single()
+                                                     Assert.Equal("PAYMEN01", Convert.ToString(settlement("qPaymentModeID")))
+                                                     Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), CDate(settlement("AccDate")))
+                                                     Assert.Equal("Settled in full", Convert.ToString(settlement("TrnRemark")))
+                                                     Dim settleID As String = Convert.ToString(settlement("qSettleID"))
+                                                     TickCell(grid, ListedIn(grid, "qSettleID").IndexOf(settleID), "Selection")
+                                                     Press(oUC, "btnSaveSett")
+                                                     Assert.Contains("Reversed 1 records.", Messages)
+                                                     Assert.DoesNotContain(settleID, ListedIn(grid, "qSettleID"))
                                                  End Sub)
         Finally
             eodDone("S_Value") = eodBefore

@@ -478,11 +478,51 @@ Namespace Services
         End Sub
 
         Public Sub UpdateSettlementTrnbyTrnID(ByVal arrDataIn As String(), ByVal Backdated As Boolean, ByVal AccDate As Date, ByVal PayMode As String, ByVal PayRef As String, ByVal Remarks As String, ByRef RecActSettle As Integer, ByRef RecActNotSettle As Integer) Implements IProcessingService.UpdateSettlementTrnbyTrnID
-            RecActSettle = If(arrDataIn, New String() {}).Count(Function(id) Not String.IsNullOrEmpty(id))
+            ' Each record is "trade ID,amount settled,adjustment,bank account[~second account],...". A trade still
+            ' unsettled is settled under a new settlement ID, accounted on the date given (on its own later
+            ' settlement date when the settlement is not backdated: a future settlement), with the payment mode,
+            ' reference and remarks sent: it leaves the unsettled view, and each settlement listing (the reversal
+            ' view, the listing by accounting date, the settlement and its detail) takes the columns its table
+            ' declares. A record naming no unsettled trade is not settled.
+            RecActSettle = 0
             RecActNotSettle = 0
-            ' Each record starts with the trade's ID; a settled trade is no longer listed as unsettled.
             For Each record As String In If(arrDataIn, New String() {}).Where(Function(r) Not String.IsNullOrEmpty(r))
-                Delete("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", record.Split(","c)(0))
+                Dim fields As String() = record.Split(","c)
+                Dim trade As DataRow = PlainRows("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", fields(0)).Rows.Cast(Of DataRow).FirstOrDefault()
+                If trade Is Nothing Then
+                    RecActNotSettle += 1
+                    Continue For
+                End If
+                Dim values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+                For Each column As DataColumn In trade.Table.Columns
+                    values(column.ColumnName) = trade(column)
+                Next
+                values.Remove("RevDate")
+                Dim payDate As Object = ToType(trade("PayDate"), GetType(Date))
+                Dim accountedOn As Date = If(Not Backdated AndAlso Not IsDBNull(payDate) AndAlso CDate(payDate) > AccDate.Date, CDate(payDate), AccDate.Date)
+                Dim accounts As String() = fields(3).Split("~"c)
+                values("qSettleID") = NextNo("SET")
+                values("AccDate") = accountedOn
+                values("SettleDate") = If(IsDBNull(payDate), accountedOn, payDate)
+                values("SettleAmt") = fields(1)
+                values("Adjustment") = fields(2)
+                values("qBankAccNo") = accounts(0)
+                values("SettleBankAcc") = accounts(0)
+                values("qBankAccNo2") = If(accounts.Length > 1, accounts(1), Nothing)
+                values("qCurrencyCode") = trade("SettCurrency")
+                values("qPaymentModeID") = PayMode
+                values("PaymentRef") = PayRef
+                values("Remarks") = Remarks
+                values("TrnRemark") = Remarks
+                values("KeyInDate") = Date.Now
+                For Each listing As DataTable In {New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.v_BoAAASettlementTrnReversalDataTable, New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.pBoAAASettTranDataTable,
+                                                  New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.BoAAASettlementTrnDataTable, New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable}
+                    Insert(listing.TableName, listing.Columns.Cast(Of DataColumn).Where(Function(c) values.ContainsKey(c.ColumnName)).SelectMany(Function(c) New Object() {c.ColumnName, values(c.ColumnName)}).ToArray())
+                Next
+                If Store.Find("qEventTrxID", "BoAAAPositionTrn", "qEventTrxID", fields(0)) IsNot Nothing Then Upsert("BoAAAPositionTrn", 1, "qEventTrxID", fields(0), "qSettleID", values("qSettleID"), "SettFlag", "1")
+                If Store.Find("qEventTrxID", "pBoAAAPositionTranSettMasterDetailSelect", "qEventTrxID", fields(0)) IsNot Nothing Then Upsert("pBoAAAPositionTranSettMasterDetailSelect", 1, "qEventTrxID", fields(0), "SettleID", values("qSettleID"))
+                Delete("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", fields(0))
+                RecActSettle += 1
             Next
         End Sub
 

@@ -347,12 +347,18 @@ Namespace Services
         End Function
 
         Public Function GetSettByAccDate(ByVal dateValue As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ProductType As String) As DsProGenBo.pBoAAASettTranDataTable Implements IRadarPortFolioService.GetSettByAccDate
-            Return ListRows(New DsProGenBo.pBoAAASettTranDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qProductType", KeyOrAll(ProductType))
+            ' The settlements accounted on the date given.
+            Dim result As DsProGenBo.pBoAAASettTranDataTable = ListRows(New DsProGenBo.pBoAAASettTranDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qProductType", KeyOrAll(ProductType))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(Function(r) Not InRange(r, "AccDate", dateValue, dateValue)).ToArray()
+                row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetSettlementView(ByVal ProductType As String, ByVal SettleDate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementView
-            ' The settlements not reversed.
-            Dim result As DsProGenBo.v_BoAAASettlementTrnReversalDataTable = ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            ' The settlements not reversed (of every fund for ALLFUNDS).
+            Dim result As DsProGenBo.v_BoAAASettlementTrnReversalDataTable = ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(If(FundCode = "ALLFUNDS", "", FundCode)), "qStockCode", KeyOrAll(StockCode))
             For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(AddressOf Reversed).ToArray()
                 row.Delete()
             Next
