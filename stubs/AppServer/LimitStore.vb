@@ -121,10 +121,10 @@ Public Module LimitStore
         Return result
     End Function
 
-    ''' <summary>The veto, tenor and limit of a cash placement of the fund in the stock.</summary>
+    ''' <summary>The veto check ("True" when the fund may deal in the stock), tenor and limit of a cash placement of the fund in the stock.</summary>
     Public Sub CashLimit(ByVal fundCode As String, ByVal stockCode As String, ByRef veto As String, ByRef tenor As Integer, ByRef threshold As Double, ByRef ruleMax As Double)
         Dim vetoError As String = ""
-        veto = (Not LimitStore.Veto(fundCode, stockCode, vetoError)).ToString()
+        veto = LimitStore.Veto(fundCode, stockCode, vetoError).ToString()
         Dim productType As String = Desc("qProductType", "aaAAASecuritySdf", "qStockCode", stockCode)
         Dim tenors As DataTable = StoreRows("_Limit_TenorLimitSdf", "qFundCode", fundCode, "qProductType", If(productType = "", Nothing, productType))
         tenor = If(tenors.Rows.Count > 0, CInt(Num(tenors.Rows(0)("Tenor"))), 0)

@@ -335,8 +335,8 @@ Public Class ScreensOfPiece5Tests
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_ExistingDataDetected, Messages)
     End Sub
 
-    ' CASH > Bank Book: View lists the fund's bank account movements with the running balance; with no
-    ' bank account chosen nothing is listed.
+    ' CASH > Bank Book: View lists the fund's movements on the chosen bank account between the dates chosen,
+    ' with the running balance; with no bank account chosen nothing is listed.
     <Fact>
     Public Sub BankBookListsTheMovementsWithARunningBalance()
         SignIn()
@@ -349,10 +349,19 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal(0, view.RowCount)
 
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue("BANKAC01")
+                    Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpStartDate").DateTime = New Date(2026, 12, 1)
+                    Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpEndDate").DateTime = New Date(2026, 12, 15)
                     Press(UC, "btnView")
                     Dim ids As List(Of String) = ShownIn(view, "TranID")
                     Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
                     Assert.Equal(1200.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0002"), "CalBal")))
+
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue("BANKAC09")
+                    Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpStartDate").DateTime = New Date(2026, 1, 1)
+                    Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpEndDate").DateTime = New Date(2026, 1, 31)
+                    Press(UC, "btnView")
+                    Assert.Equal({"", "BB9-0101", "BB9-0102"}, ShownIn(view, "TranID").ToArray())
+                    Assert.Equal(337500.0, CDbl(view.GetRowCellValue(2, "CalBal")))
                 End Sub)
         Assert.Empty(Messages)
     End Sub
@@ -550,7 +559,8 @@ Public Class ScreensOfPiece5Tests
     End Sub
 
     ' CASH > Non-Omnibus Placement Editing: Load Placement lists the placements maturing on the chosen date
-    ' with each fund's cash left and the interest due; a changed injection recomputes them; a selected
+    ' with each fund's cash left, the interest due and no injection where the placement is its principal and
+    ' interest; a changed injection recomputes them; a selected
     ' placement its fund's cash can't cover is refused, one over its cash limit is held as a breach,
     ' one within both is saved and listed again; a breach approved with a remark is saved with its approval.
     ' Global Limit shows each issuer group's share of the deposits held with the selected placements.
@@ -574,6 +584,7 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal({"P5PLC02", "P5PLC01"}, ShownIn(view, "qCshTrnID").ToArray())
                     Assert.Equal(400000D, CDec(view.GetRowCellValue(1, "CashLeft")))
                     Assert.Equal(328.77D, CDec(view.GetRowCellValue(1, "InterestDue")))
+                    Assert.Equal(0D, CDec(view.GetRowCellValue(1, "Injection")))
 
                     view.SetRowCellValue(1, "Injection", 20000)
                     Assert.Equal(120000D, CDec(view.GetRowCellValue(1, "Total")))

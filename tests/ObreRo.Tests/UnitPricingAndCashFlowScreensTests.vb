@@ -89,13 +89,14 @@ Public Class UnitPricingAndCashFlowScreensTests
 
     ' CASH > Settled Maturity Adjustment: Download lists the settled maturities of the trade date as
     ' magnitudes with their total; an adjusted income replaces the income in the total and, confirmed,
-    ' is saved as the placement's income and settle amount; saving with nothing ticked is refused. With
-    ' a fund chosen (its text selected, as picking it leaves it) only that fund's are listed.
+    ' is saved as the placement's income and settle amount, and listed so when downloaded again; saving
+    ' with nothing ticked is refused. With a fund chosen (its text selected, as picking it leaves it) only
+    ' that fund's are listed.
     <Fact>
     Public Sub SettledMaturityAdjustmentSavesTheAdjustedIncome()
         SignIn()
         Dim UC As New ObreRo.UCRCSettlementAdjForMaturity
-        Dim listed As DataTable = Nothing, ofFund As DataTable = Nothing
+        Dim listed As DataTable = Nothing, ofFund As DataTable = Nothing, reloaded As DataTable = Nothing
         Dim totalAfterEdit As Decimal
         OpenTab(UC, "Settled Maturity Adjustment", Sub()
                                                        Press(UC, "btnSaveAdjustment")
@@ -108,6 +109,8 @@ Public Class UnitPricingAndCashFlowScreensTests
                                                        UC.GridView1.SetRowCellValue(row, "Selection", True)
                                                        Answers.Enqueue(DialogResult.Yes)
                                                        Press(UC, "btnSaveAdjustment")
+                                                       Press(UC, "btnLoadAll")
+                                                       reloaded = CType(UC.GridControl1.DataSource, DataTable).Copy()
                                                        UC.cmbFundCode.SetMyValue("FUND02")
                                                        UC.cmbFundCode.Focus()
                                                        UC.cmbFundCode.SelectAll()
@@ -120,6 +123,8 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal(102500D, CDec(listed.Select("qEventTrxID = 'S5DMAT01'")(0)("Total")))
         Assert.Equal(51200D, CDec(listed.Select("qEventTrxID = 'S5DMAT02'")(0)("Total")))
         Assert.Equal(102600D, totalAfterEdit)
+        Assert.Equal(2600D, CDec(reloaded.Select("qEventTrxID = 'S5DMAT01'")(0)("TranIncome")))
+        Assert.Equal(102600D, CDec(reloaded.Select("qEventTrxID = 'S5DMAT01'")(0)("Total")))
         Dim saved As DataRow = StoreRow("BoAAAPositionTrn", "qEventTrxID = 'S5DMAT01'")
         Assert.Equal(-2600D, CDec(saved("TranIncome")))
         Assert.Equal(102600D, CDec(saved("SCNetProceed")))

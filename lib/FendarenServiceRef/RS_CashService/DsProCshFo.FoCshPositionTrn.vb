@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of FoCshPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("FoCshPositionTrn", "Cost", GetType(Decimal), "CustodianCode", GetType(String), "CustodianFee", GetType(Double), "DealerKeyInBy", GetType(String), "DealerKeyInDate", GetType(DateTime), "ErrDesc", GetType(String), "ExchgRateSF", GetType(Double), "FaceValue", GetType(Double), "FIDealer", GetType(String), "FoCshAccruedValuation", GetType(String), "InterestRM", GetType(String), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "LiquidityProceed", GetType(Decimal), "MaturityDate", GetType(DateTime), "MaturityPrinciple", GetType(String), "OmgeoFlag", GetType(String), "PayDate", GetType(DateTime), "Proceed", GetType(Decimal), "qCPCode", GetType(String), "qCshTrnID", GetType(String), "qCshType", GetType(String), "qFundCode", GetType(String), "qOrderBreachID", GetType(String), "qStockCode", GetType(String), "qTranMethod", GetType(String), "qTrnCode", GetType(String), "Rate", GetType(Decimal), "Remarks", GetType(String), "RolloverFlag", GetType(String), "SettCurrency", GetType(String), "SettleGroup", GetType(String), "SourceBankAccNo", GetType(String), "Tenor", GetType(Decimal), "TradeDate", GetType(DateTime), "Uploaded", GetType(String), "ValueDate", GetType(DateTime))
+                MyBase.New("FoCshPositionTrn", "Cost", GetType(Decimal), "CustodianCode", GetType(String), "CustodianFee", GetType(Double), "DealerKeyInBy", GetType(String), "DealerKeyInDate", GetType(DateTime), "ErrDesc", GetType(String), "ExchgRateSF", GetType(Double), "FaceValue", GetType(Double), "FIDealer", GetType(String), "FoCshAccruedValuation", GetType(String), "InterestRM", GetType(Decimal), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "LiquidityProceed", GetType(Decimal), "MaturityDate", GetType(DateTime), "MaturityPrinciple", GetType(Decimal), "OmgeoFlag", GetType(String), "PayDate", GetType(DateTime), "Proceed", GetType(Decimal), "qCPCode", GetType(String), "qCshTrnID", GetType(String), "qCshType", GetType(String), "qFundCode", GetType(String), "qOrderBreachID", GetType(String), "qStockCode", GetType(String), "qTranMethod", GetType(String), "qTrnCode", GetType(String), "Rate", GetType(Decimal), "Remarks", GetType(String), "RolloverFlag", GetType(String), "SettCurrency", GetType(String), "SettleGroup", GetType(String), "SourceBankAccNo", GetType(String), "Tenor", GetType(Decimal), "TradeDate", GetType(DateTime), "Uploaded", GetType(String), "ValueDate", GetType(DateTime))
             End Sub
 
             Public Function NewFoCshPositionTrnRow() As FoCshPositionTrnRow
@@ -115,11 +115,11 @@ Namespace RS_CashService
                 End Set
             End Property
 
-            Public Property InterestRM As String
+            Public Property InterestRM As Decimal
                 Get
-                    Return GetValue(Of String)("InterestRM")
+                    Return GetValue(Of Decimal)("InterestRM")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("InterestRM") = value
                 End Set
             End Property
@@ -160,11 +160,11 @@ Namespace RS_CashService
                 End Set
             End Property
 
-            Public Property MaturityPrinciple As String
+            Public Property MaturityPrinciple As Decimal
                 Get
-                    Return GetValue(Of String)("MaturityPrinciple")
+                    Return GetValue(Of Decimal)("MaturityPrinciple")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("MaturityPrinciple") = value
                 End Set
             End Property

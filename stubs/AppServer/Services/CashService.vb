@@ -39,18 +39,50 @@ Namespace Services
         End Sub
 
         Public Function DownloadAllSettledMaturity(ByVal g_CurrentCompanyID As String, ByVal TradeDate As Date, ByVal Fund As String, ByVal U_ID As String) As DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable Implements ICashService.DownloadAllSettledMaturity
-            Return Filtered(New DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable, "qCompanyID", g_CurrentCompanyID, "TradeDate", TradeDate, "qFundCode", Fund, "U_ID", U_ID)
+            ' Each settled maturity of the date (and fund) with the income its transaction (BoAAAPositionTrn) holds, where
+            ' one is kept: an interest adjustment saved there shows when the list is loaded again.
+            Dim result As DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable = Filtered(New DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionDataTable, "qCompanyID", g_CurrentCompanyID, "TradeDate", TradeDate, "qFundCode", Fund, "U_ID", U_ID)
+            For Each row As DsProCshBo.pBoCshDownloadAllSettledMaturityTransactionRow In result.Rows
+                Dim income As String = Desc("TranIncome", "BoAAAPositionTrn", "qEventTrxID", row("qEventTrxID"))
+                If income <> "" Then row("TranIncome") = ToType(income, GetType(Decimal))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function DownloadMaturity(ByVal Currency As String, ByVal BizDate As Date, ByVal BizDate2 As Date, ByVal LazBizDate As Date, ByVal SecDesc As String, ByVal FundCode As String, ByVal Trustee As String, ByVal U_ID As String) As DataTable Implements ICashService.DownloadMaturity
-            ' The maturing placements of the currency (and fund and financial institution, when given), amounts, flag and dates typed.
+            ' The maturing placements of the currency (and fund and financial institution, when given), amounts, flag and dates typed,
+            ' each with the columns of a placement row that the screen lists, re-places and adds new placements to: where the
+            ' store keeps none, its roll-over flag (0, not rolled over), settlement currency (the placement's), issuer (its
+            ' financial institution's), transaction code (FP for a fixed deposit type, else RP), product type (CSH), custodian
+            ' and payment entity (the fund's), exchange rate (fund to placement currency on the business date) and custodian fee (0).
             Dim result As DataTable = Table("BoCshPositionMstHst").Clone()
+            For Each column As String In {"CshRollOverFlag", "SettCurrency", "qIssuerCode", "qTrnCode", "qProductType", "CustodianCode", "PaymentEntity", "ExchgRateSF", "CustodianFeeFC"}
+                If Not result.Columns.Contains(column) Then result.Columns.Add(column, GetType(String))
+            Next
             For Each column As DataColumn In result.Columns
-                If {"UnitFaceValue", "TranIncome", "TranYTM", "BufferAbsolute", "BufferPercentage", "CshTrnAccruedValuation"}.Contains(column.ColumnName) Then column.DataType = GetType(Decimal)
-                If column.ColumnName = "SettFlag" Then column.DataType = GetType(Integer)
+                If {"UnitFaceValue", "TranIncome", "TranYTM", "BufferAbsolute", "BufferPercentage", "CshTrnAccruedValuation", "ExchgRateSF", "CustodianFeeFC"}.Contains(column.ColumnName) Then column.DataType = GetType(Decimal)
+                If {"SettFlag", "CshRollOverFlag"}.Contains(column.ColumnName) Then column.DataType = GetType(Integer)
                 If column.ColumnName.EndsWith("Date") Then column.DataType = GetType(Date)
             Next
-            Return Filtered(result, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc)
+            Filtered(result, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc)
+            For Each row As DataRow In result.Rows
+                Dim fund As String = Text(row("qFundCode"))
+                Dim fill = Sub(column As String, value As Object)
+                               If IsDBNull(row(column)) Then row(column) = ToType(value, result.Columns(column).DataType)
+                           End Sub
+                fill("CshRollOverFlag", 0)
+                fill("SettCurrency", row("qCurrencyCode"))
+                fill("qIssuerCode", Desc("qIssuerCode", "aaCshCounterPartyPdf", "qCPCode", row("qCPCode")))
+                fill("qTrnCode", If(Text(row("qStockCode")).StartsWith("F"), "FP", "RP"))
+                fill("qProductType", "CSH")
+                fill("CustodianCode", Desc("qCPCode", "aaAAAFundSdf", "qFundCode", fund))
+                fill("PaymentEntity", Desc("PaymentEntityLoc", "aaAAAFundSdf", "qFundCode", fund))
+                fill("ExchgRateSF", New UtilityService().GetExchangeRate(BizDate, Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", fund), Text(row("qCurrencyCode")), 1, "F", 3))
+                fill("CustodianFeeFC", 0)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function DownloadMaturityProposeDeal(ByVal g_CurrentCompanyID As String, ByVal ValueDate As Date, ByVal StringValue As String) As DsProGenBo.pBoAAAPositionMstHstSelectByMaturityDateCashProposeDealDataTable Implements ICashService.DownloadMaturityProposeDeal

@@ -113,7 +113,14 @@ Namespace Services
         End Function
 
         Public Function GenAccountMov(ByVal g_CurrentCompanyID As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal Fund As String, ByVal GLCode As String, ByVal arg5 As Integer, ByVal arg6 As String) As DsProGenBo.sp_GenAccountMovementDataTable Implements IRadarPortFolioService.GenAccountMov
-            Return ListRows(New DsProGenBo.sp_GenAccountMovementDataTable, "qFundCode", KeyOrAll(Fund))
+            ' The fund's movements on the ledger account asked (a bank's account: fund prefix, currency and bank GL),
+            ' dated from the start date to the end date.
+            Dim result As DsProGenBo.sp_GenAccountMovementDataTable = ListRows(New DsProGenBo.sp_GenAccountMovementDataTable, "qFundCode", KeyOrAll(Fund), "GLCode", GLCode)
+            For Each row As DataRow In result.Select().Where(Function(r) Not InRange(r, "TrnDate", StartDate, EndDate))
+                row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub GenCSVRamEcl(ByVal DtBizDate As Date) Implements IRadarPortFolioService.GenCSVRamEcl
