@@ -366,51 +366,74 @@ Public Class PricingAndCashServiceScreensTests
         Assert.Equal(3.25, CDbl(row("Yield")), 6)
     End Sub
 
-    ' PORTFOLIO > Transaction Approval, manual journals: the pending journals of the date are listed;
-    ' one keyed in by the approver is refused, another is approved (on the server) and leaves the
-    ' pending list.
+    ' PORTFOLIO > Transaction Approval (the sample company approves its transactions, one tier), manual
+    ' journals: the pending journals of the date are listed; one keyed in by the approver is refused,
+    ' another is approved (on the server) and leaves the pending list. The bond and equity deals listed
+    ' are those traded on the date; a bond deal approved leaves the list.
     <Fact>
     Public Sub ManualJournalIsApprovedAndLeavesThePendingList()
         SignIn()
-        ' A company that approves its transactions (the sample company does not).
-        AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "True")
         Dim uc As New UcRPTranApproval
         Dim pending As New List(Of String)
         Dim pendingAfter As New List(Of String)
         Dim cashDeals As List(Of String) = Nothing
-        Try
-            OpenTab(uc, "Transaction Approval", Sub()
-                                                    uc.DtBizDate.DateTime = New Date(2026, 12, 21)
-                                                    uc.CmbCAClass.SelectedIndex = 6
-                                                    For i As Integer = 0 To uc.GridViewTran.RowCount - 1
-                                                        pending.Add(CStr(uc.GridViewTran.GetRowCellValue(i, "DealID")))
-                                                    Next
-                                                    Dim own As Integer = pending.IndexOf("JVH14A")
-                                                    uc.GridViewTran.FocusedRowHandle = own
-                                                    uc.GridViewTran.SelectRow(own)
-                                                    uc.BtnApprove.PerformClick()
-                                                    uc.GridViewTran.UnselectRow(own)
-                                                    Dim other As Integer = pending.IndexOf("JVH14B")
-                                                    uc.GridViewTran.FocusedRowHandle = other
-                                                    uc.GridViewTran.SelectRow(other)
-                                                    Answers.Enqueue(DialogResult.Yes)
-                                                    uc.BtnApprove.PerformClick()
-                                                    For i As Integer = 0 To uc.GridViewTran.RowCount - 1
-                                                        pendingAfter.Add(CStr(uc.GridViewTran.GetRowCellValue(i, "DealID")))
-                                                    Next
-                                                    ' The cash deals traded on the date (class CSH).
-                                                    uc.DtBizDate.DateTime = New Date(2026, 1, 2)
-                                                    uc.CmbCAClass.SelectedIndex = 1
-                                                    cashDeals = ListedIn(uc.GridTran, "DealID")
-                                                End Sub)
-        Finally
-            AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "False")
-        End Try
+        Dim januaryJournals As List(Of String) = Nothing, equityDeals As List(Of String) = Nothing
+        Dim bondDeals As New List(Of String), bondDealsAfter As New List(Of String)
+        Dim Shown = Function() Enumerable.Range(0, uc.GridViewTran.RowCount).Select(Function(i) CStr(uc.GridViewTran.GetRowCellValue(i, "DealID"))).ToList()
+        OpenTab(uc, "Transaction Approval", Sub()
+                                                uc.DtBizDate.DateTime = New Date(2026, 12, 21)
+                                                uc.CmbCAClass.SelectedIndex = 6
+                                                For i As Integer = 0 To uc.GridViewTran.RowCount - 1
+                                                    pending.Add(CStr(uc.GridViewTran.GetRowCellValue(i, "DealID")))
+                                                Next
+                                                Dim own As Integer = pending.IndexOf("JVH14A")
+                                                uc.GridViewTran.FocusedRowHandle = own
+                                                uc.GridViewTran.SelectRow(own)
+                                                uc.BtnApprove.PerformClick()
+                                                uc.GridViewTran.UnselectRow(own)
+                                                Dim other As Integer = pending.IndexOf("JVH14B")
+                                                uc.GridViewTran.FocusedRowHandle = other
+                                                uc.GridViewTran.SelectRow(other)
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                uc.BtnApprove.PerformClick()
+                                                For i As Integer = 0 To uc.GridViewTran.RowCount - 1
+                                                    pendingAfter.Add(CStr(uc.GridViewTran.GetRowCellValue(i, "DealID")))
+                                                Next
+                                                ' The cash deals traded on the date (class CSH), the journals of that date.
+                                                uc.DtBizDate.DateTime = New Date(2026, 1, 2)
+                                                uc.CmbCAClass.SelectedIndex = 1
+                                                cashDeals = ListedIn(uc.GridTran, "DealID")
+                                                uc.CmbCAClass.SelectedIndex = 6
+                                                januaryJournals = Shown()
+                                                ' The equity deals traded on 1 Dec 2026 (class EQT).
+                                                uc.DtBizDate.DateTime = New Date(2026, 12, 1)
+                                                uc.CmbCAClass.SelectedIndex = 2
+                                                equityDeals = ListedIn(uc.GridTran, "DealID")
+                                                ' The bond deals traded on 14 Dec 2026 (class BND); BNDC02 is approved.
+                                                uc.DtBizDate.DateTime = New Date(2026, 12, 14)
+                                                uc.CmbCAClass.SelectedIndex = 0
+                                                bondDeals = Shown()
+                                                Dim bond As Integer = bondDeals.IndexOf("BNDC02")
+                                                uc.GridViewTran.FocusedRowHandle = bond
+                                                uc.GridViewTran.SelectRow(bond)
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                uc.BtnApprove.PerformClick()
+                                                bondDealsAfter = Shown()
+                                            End Sub)
         Assert.Equal(New String() {"JVH14A", "JVH14A", "JVH14B", "JVH14B"}, pending.OrderBy(Function(j) j).ToArray())
         Assert.Contains("Dealer ID must be different with Approver ID", Messages)
         Assert.Contains(MainMdl.MYLanguage.Str_SuccessfullySaved, Messages)
         Assert.Equal(New String() {"JVH14A", "JVH14A"}, pendingAfter.ToArray())
         Assert.Equal({"CSHTRN01"}, cashDeals)
+        Assert.Equal({"JV00000101"}, januaryJournals)
+        Assert.Contains("J39STK01", equityDeals)
+        Assert.DoesNotContain("STK00006881", equityDeals)
+        Assert.Contains("BNDC02", bondDeals)
+        Assert.DoesNotContain("BNDTRN01", bondDeals)
+        Assert.DoesNotContain("J39BNDTRN01", bondDeals)
+        Assert.Equal(bondDeals.Where(Function(d) d <> "BNDC02"), bondDealsAfter)
+        Dim approval As DataRow = AppServer.Store.Table("FoAAAApprovalTrn").Select("qEventTrxID = 'BNDC02'").Single()
+        Assert.Equal("BND|admin", CStr(approval("ComplianceAssetClass")) & "|" & CStr(approval("ApprovedBy")))
         Dim journals As DataRow() = AppServer.Store.Table("BoAAAManualJournalTrn").Select("JournalID IN ('JVH14A', 'JVH14B')")
         Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
     End Sub
@@ -427,8 +450,7 @@ Public Class PricingAndCashServiceScreensTests
         Dim offered As String = Nothing, capped As String = Nothing, newID As String = Nothing
         Dim approvals As List(Of String) = Nothing, approvalsAfter As List(Of String) = Nothing
         Dim ListedIDs = Function(view As GridView) Enumerable.Range(0, view.RowCount).Select(Function(i) CStr(view.GetRowCellValue(i, "qApprovalID"))).ToList()
-        ' A company that approves its transactions within limits (the sample company does not).
-        AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "True")
+        ' A company that approves its transactions within limits (the sample company has no limits).
         AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApprovalLimit", "S_Value", "True")
         Try
             OpenTab(uc, "Transaction Approval", Sub()
@@ -468,7 +490,6 @@ Public Class PricingAndCashServiceScreensTests
                                                     uc.BtnApprovedTran.PerformClick()
                                                 End Sub)
         Finally
-            AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "False")
             AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApprovalLimit", "S_Value", "False")
         End Try
         Assert.Contains("DEL00000001", before)

@@ -413,7 +413,14 @@ Public Class ScreensOfPiece3TransactionTests
                                                  GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbStockCode"), {EventArgs.Empty})
                                                  Assert.Empty(Messages)
                                                  Assert.Equal("MYR", Convert.ToString(Find(Of TextEdit)(oUC, "TxtSettCurrency").EditValue))
-                                                 Pick(oUC, "CmbBrokerCode", "BRK01")
+                                                 ' The broker look-up lists the stock brokers, no custodian.
+                                                 Dim brokerCombo As LookUpEdit = Find(Of LookUpEdit)(oUC, "CmbBrokerCode")
+                                                 TypeInto(brokerCombo, "%")
+                                                 brokerCombo.ClosePopup()
+                                                 Dim brokers As List(Of String) = CType(brokerCombo.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qCPCode"))).ToList()
+                                                 Assert.Contains("BRK01", brokers)
+                                                 Assert.DoesNotContain("CUST01", brokers)
+                                                 brokerCombo.EditValue = "BRK01"
                                                  Pick(oUC, "CmbCustodian", "CUST01")
                                                  Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue = 1000D
                                                  Find(Of TextEdit)(oUC, "TxtPrice").EditValue = 2.5D
@@ -423,6 +430,18 @@ Public Class ScreensOfPiece3TransactionTests
                                                  Assert.Equal("FUND02|5347|BRK01|Pending Upload", String.Join("|", staged("qFundCode"), staged("qStockCode"), staged("qCPCode"), staged("Status")))
                                                  Assert.Equal(1000D, Convert.ToDecimal(staged("UnitFaceValue")))
                                                  Assert.NotEqual("", Convert.ToString(staged("qEventTrxID")))
+
+                                                 ' Uploaded, the deal is listed again with the sample deals traded since 1 Dec 2026.
+                                                 Answers.Enqueue(DialogResult.Yes)
+                                                 Press(oUC, "BtnUpload")
+                                                 Assert.Contains("1 Transaction(s) Uploaded. Please roll EQT Transaction for any backdated transaction(s).", Messages)
+                                                 Find(Of DateEdit)(oUC, "DtpTradeDate").EditValue = #12/1/2026#
+                                                 Press(oUC, "BtnSearch")
+                                                 Dim listed As DataTable = CType(Find(Of GridControl)(oUC, "GridMst").DataSource, DataTable)
+                                                 Dim ids As List(Of String) = listed.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qEventTrxID"))).ToList()
+                                                 Assert.Contains("J45CEQT01", ids)
+                                                 Assert.Contains("J45CEQT02", ids)
+                                                 Assert.Single(listed.Rows.Cast(Of DataRow)(), Function(r) String.Join("|", r("qFundCode"), r("qStockCode"), r("qCPCode"), CDec(r("UnitFaceValue")), CDec(r("TranPrice"))) = "FUND02|5347|BRK01|1000|2.5")
                                              End Sub)
     End Sub
 

@@ -111,7 +111,8 @@ Namespace Services
         End Function
 
         Public Function GetFoBndPositionTrnTranApproval(ByVal CAClass As String, ByVal DtBizDate As Date) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndPositionTrnTranApproval
-            Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable)
+            ' The bond deals traded on the business date, for the approvers to see.
+            Return FilteredBetween(New dsProBndFo.FoBndPositionTrnDataTable, "TradeDate", DtBizDate, DtBizDate)
         End Function
 
         Public Function GetFoBndTranByBreachID(ByVal BreachID As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranByBreachID

@@ -325,7 +325,13 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionTrnForTranApproval(ByVal CAClass As String, ByVal DtBizDate As Date) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnForTranApproval
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+            ' The equity deals traded on the business date, for the approvers to see.
+            Dim result As DsProEqtFo.FoEqtPositionTrnDataTable = ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not InRange(row, "TradeDate", DtBizDate, DtBizDate) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetFoEqtPositionTrnHstByOrdGrpID_OmnibusFundGrpCode(ByVal qBlockID As String, ByVal qFundCode As String) As DsProEqtFo.FoEqtPositionTrnHstDataTable Implements IRadarStockService.GetFoEqtPositionTrnHstByOrdGrpID_OmnibusFundGrpCode
