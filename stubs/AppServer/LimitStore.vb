@@ -260,10 +260,12 @@ Public Module LimitStore
 
     ''' <summary>
     ''' Pairs the uploaded holdings of the counterparty (BoAAAPHMTempTrn) with the fund's stored
-    ''' holding (BoAAAPositionMstHst, column UnitFaceValue): ME when a code is not mapped, MR when no holding
-    ''' is stored, MS when the units agree and MF when they differ (DiffCheck the difference).
+    ''' holding on the value date (AdjUFV: each holding's last BoAAAPositionMstHst row on or before it,
+    ''' column UnitFaceValue, summed), naming the stock and its product type from the security master:
+    ''' ME when a code is not mapped, MR when no holding is stored, MS when the units agree and MF when
+    ''' they differ (DiffCheck the difference).
     ''' </summary>
-    Public Function HoldingMatch(Of T As DataTable)(ByVal result As T, ByVal cpCode As String, ByVal fundCode As String) As T
+    Public Function HoldingMatch(Of T As DataTable)(ByVal result As T, ByVal valueDate As Date, ByVal cpCode As String, ByVal fundCode As String) As T
         For Each ext As DataRow In StoreRows("BoAAAPHMTempTrn", "qCPCode", cpCode).Rows
             Dim row As DataRow = result.NewRow()
             For Each column As String In {"ExtFundCode", "ExtStockCode", "qFundCode", "qStockCode"}
@@ -273,16 +275,21 @@ Public Module LimitStore
             row("ExtUFV") = extUFV
             Dim fund As String = If(Text(row("qFundCode")), "")
             Dim stock As String = If(Text(row("qStockCode")), "")
+            row("StockName") = Desc("StockName", "aaAAASecuritySdf", "qStockCode", stock)
+            row("qProductType") = Desc("qProductType", "aaAAASecuritySdf", "qStockCode", stock)
             If fund = "" OrElse stock = "" OrElse fund = "N/A" OrElse stock = "N/A" Then
                 row("MatchStatus") = "ME"
                 row("DiffCheck") = extUFV
             Else
-                Dim holding As DataTable = StoreRows("BoAAAPositionMstHst", "qFundCode", fund, "qStockCode", stock)
-                If holding.Rows.Count = 0 OrElse Not holding.Columns.Contains("UnitFaceValue") Then
+                Dim holding As DataRow() = StoreRows("BoAAAPositionMstHst", "qFundCode", fund, "qStockCode", stock).Select().Where(Function(r) InRange(r, "HistoryDate", Date.MinValue, valueDate)) _
+                    .GroupBy(Function(r) Text(r("qMasterID"))).Select(Function(g) g.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()).ToArray()
+                If holding.Length = 0 OrElse Not holding(0).Table.Columns.Contains("UnitFaceValue") Then
                     row("MatchStatus") = "MR"
                     row("DiffCheck") = extUFV
                 Else
-                    Dim diff As Double = extUFV - Num(holding.Rows(0)("UnitFaceValue"))
+                    Dim held As Double = holding.Sum(Function(r) Num(r("UnitFaceValue")))
+                    Dim diff As Double = extUFV - held
+                    row("AdjUFV") = held
                     row("MatchStatus") = If(diff = 0, "MS", "MF")
                     row("DiffCheck") = diff
                 End If

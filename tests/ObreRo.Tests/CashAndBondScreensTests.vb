@@ -306,20 +306,26 @@ Public Class CashAndBondScreensTests
     End Sub
 
     ' PORTFOLIO > Cash Capital Transaction: a row without a fund is refused; an injection of 10,000
-    ' (its foreign proceed worked out at the rate shown) and a withdrawal of 2,500 to income are
-    ' listed with their signs, and answered Yes both reach the server.
+    ' (its foreign proceed worked out at the rate shown: 1 in the fund's own currency, the inverse of
+    ' the stored USD/MYR rate for dollars) and a withdrawal of 2,500 to income are listed with their
+    ' signs, and answered Yes both reach the server.
     <Fact>
     Public Sub CashCapitalTransactionListsInjectionAndWithdrawalAndUploadsThem()
         SignIn()
         Dim uc As New ObreRo.UcRPCashCapitalTrn
         Dim remark As String = "S5A capital " & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim refused As String() = Nothing, rate As Decimal, listed As DataTable = Nothing, currencies As List(Of String) = Nothing
+        Dim refused As String() = Nothing, rate As Decimal, dollarRate As Decimal, listed As DataTable = Nothing, currencies As List(Of String) = Nothing
         AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "PaymentEntityLoc", "PE5", "PaymentEntityFor", "PE5")
         OpenTab(uc, "Capital Transaction", Sub()
                                                Find(Of TextEdit)(uc, "txtTrAmount").Text = "10000"
                                                Press(uc, "btnToGrid")
                                                refused = Messages.ToArray()
                                                Messages.Clear()
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
+                                               PickFromList(uc, "cmbCurrencyCode", "CAP*USD")
+                                               Find(Of RadioGroup)(uc, "rgType").SelectedIndex = 0
+                                               Find(Of TextEdit)(uc, "txtTrAmount").Text = "10000"
+                                               dollarRate = CDec(Find(Of CalcEdit)(uc, "txtExchangeRate").EditValue)
                                                For Each leg In {New With {.Type = 0, .Amount = "10000"}, New With {.Type = 1, .Amount = "2500"}}
                                                    Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
                                                    PickFromList(uc, "cmbCurrencyCode", "CAP*MYR")
@@ -340,7 +346,9 @@ Public Class CashAndBondScreensTests
         ' The capital stocks the currency look-up offers.
         Assert.Equal({"CAP*MYR", "CAP*USD"}, currencies)
         Assert.Equal({"10000 CAPT MBB-CAP-05", "-2500 INC MBB-CAP-05"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("UnitFaceValue")).ToString("0") & " " & CStr(r("AccType")) & " " & CStr(r("qBankAccNo"))).ToArray())
-        Assert.Equal(Math.Round(10000D / rate, 2), CDec(listed.Rows(0)("FCGrossProceed")))
+        Assert.Equal(0.8D, dollarRate)
+        Assert.Equal(1D, rate)
+        Assert.Equal(10000D, CDec(listed.Rows(0)("FCGrossProceed")))
         Assert.Contains("2 " & ObreRo.MainMdl.MYLanguage.Str_RecordSaved, Messages)
         Dim sent = StoreRows("dtCapital").Where(Function(r) Convert.ToString(r("Remark")) = remark).ToArray()
         Assert.Equal({"FUND05", "FUND05"}, sent.Select(Function(r) CStr(r("qFundCode"))).ToArray())

@@ -168,13 +168,16 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub ChangePasswordOpensTheSignedInUsersDialogWhichRefusesARestrictedPassword()
+    Public Sub ChangePasswordOpensTheSignedInUsersDialogWhichRefusesTheCurrentAndARestrictedPassword()
         Dim main = StartMainWindow()
         Dim userOfDialog As String = Nothing
         RunMainWindow(main, Sub()
                                 WhenShown(Of FormUserChangePassword)(Sub(change)
                                                                          userOfDialog = CStr(GetType(FormUserChangePassword).GetField("m_UserID", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(change))
                                                                          Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtCurrentPw").Text = "Admin@2026"
+                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtNewPass").Text = "Admin@2026"
+                                                                         Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtNewPass2").Text = "Admin@2026"
+                                                                         Press(change, "BtnSave")
                                                                          Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtNewPass").Text = "Password@1"
                                                                          Find(Of DevExpress.XtraEditors.TextEdit)(change, "TxtNewPass2").Text = "Password@1"
                                                                          Press(change, "BtnSave")
@@ -182,7 +185,7 @@ Public Class MainWindowTests
                                 main.RibbonControl.Items.Cast(Of BarItem)().Single(Function(i) i.Name = "BtnChangePassword").PerformClick()
                             End Sub)
         Assert.Equal("admin", userOfDialog)
-        Assert.Contains("Password Restricted", Messages)
+        Assert.Equal({"Password are used before and restricted by system.", "Password Restricted"}, Messages.Where(Function(m) m.StartsWith("Password")).ToArray())
     End Sub
 
     <Fact>

@@ -269,6 +269,14 @@ Public Class ScreensOfPiece3Tests
                                          Assert.Equal({"1100-100", "4100-200"}, ListedIn(grid, "GLCode").OrderBy(Function(c) c).ToArray())
                                          ChooseFile(file)
                                          Press(oUC, "btnExport")
+                                         ' Over the year, the reporting groups of the fund's accounts are offered; the one
+                                         ' picked keeps its accounts listed.
+                                         Find(Of DateEdit)(oUC, "dtpStartdate").DateTime = New Date(2026, 1, 1)
+                                         endDate.DateTime = New Date(2026, 12, 31)
+                                         Press(oUC, "btnView")
+                                         PickFromList(oUC, "CmbReportingGrp1", "INCOME")
+                                         Assert.Equal({"ASSET", "INCOME"}, CType(Find(Of LookUpEdit)(oUC, "CmbReportingGrp1").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qRptGrp1ID"))).OrderBy(Function(c) c).ToArray())
+                                         Assert.Equal({"4100-200"}, ShownIn(ViewOf(oUC, "gcAccMov"), "GLCode").ToArray())
                                      End Sub)
         Dim cells As New List(Of String)
         Using stream As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.Read)

@@ -226,6 +226,8 @@ Public Class ScreensOfPiece3TransactionTests
                                                         ' The currency follows the fund.
                                                         Assert.Equal("MYR", Find(Of LookUpEdit)(oUC, "CmbCurrency").EditValue)
                                                         ListAndPick(oUC, "CmbAccountCode", "610190")
+                                                        ' The code keyed finds that account of the fund's chart alone.
+                                                        Assert.Equal({"610190"}, CType(Find(Of LookUpEdit)(oUC, "CmbAccountCode").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qGLCode"))).ToArray())
                                                         ListAndPick(oUC, "cmbAssetAccCode", "001")
                                                         Find(Of MemoEdit)(oUC, "mmDescription").Text = description
                                                         Find(Of ComboBoxEdit)(oUC, "CmbLedgerType").SelectedIndex = 0
@@ -236,7 +238,8 @@ Public Class ScreensOfPiece3TransactionTests
                                                         Find(Of CalcEdit)(oUC, "calAmount").Value = 1200.5D
                                                         Press(oUC, "btnAddLedger")
                                                         Assert.Equal(New String() {"610190"}, ListedIn(grid, "Account").ToArray())
-                                                        Assert.EndsWith("-MYR001-610190", ListedIn(grid, "GLCode")(0))
+                                                        ' The fund's GL prefix, currency and asset account, then the account.
+                                                        Assert.Equal("01-MYR001-610190", ListedIn(grid, "GLCode")(0))
                                                         ' One side only: out of balance by the amount, and it is not saved.
                                                         Assert.Equal(1200.5D, Find(Of CalcEdit)(oUC, "calOutOfBalance").Value)
                                                         Press(oUC, "btnMJournalSave")

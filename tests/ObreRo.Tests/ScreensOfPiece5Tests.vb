@@ -336,7 +336,7 @@ Public Class ScreensOfPiece5Tests
     End Sub
 
     ' CASH > Bank Book: View lists the fund's bank account movements with the running balance; with no
-    ' bank account chosen nothing is listed.
+    ' bank account chosen nothing is listed; the bank account look-up offers the fund's accounts.
     <Fact>
     Public Sub BankBookListsTheMovementsWithARunningBalance()
         SignIn()
@@ -348,7 +348,9 @@ Public Class ScreensOfPiece5Tests
                     Press(UC, "btnView")
                     Assert.Equal(0, view.RowCount)
 
-                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue("BANKAC01")
+                    ' the fund's bank accounts (of its payment entities) are offered
+                    PickFromList(UC, "cmbBank", "BANKAC01")
+                    Assert.Equal({"BANKAC01", "BANKAC09"}, CType(Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).OrderBy(Function(c) c).ToArray())
                     Press(UC, "btnView")
                     Dim ids As List(Of String) = ShownIn(view, "TranID")
                     Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))

@@ -8,7 +8,8 @@ Public Class StoppedJobsCTests
     ' PORTFOLIO > Check Utilities > Portfolio Holding Match: on the day of the custodian's holding
     ' statement shipped in the folder the company setting names, Refresh finds the file of the
     ' custodian matched by file (on today's date it has none); Import reads it by the custodian's
-    ' Excel columns and lists each holding matched, not matched (units differ) or not mapped.
+    ' Excel columns and lists each holding matched, not matched (units differ) or not mapped, against
+    ' the fund's holding on that day, with the stock's name.
     <Fact>
     Public Sub HoldingMatchImportsTheCustodiansStatementOfTheDay()
         SignIn()
@@ -36,7 +37,9 @@ Public Class StoppedJobsCTests
         Assert.Empty(Messages)
         Assert.Equal({"EXTFUND01/MAYBANK MK/Matched", "EXTFUND02/5347.KL/Not Match", "EXTFUND09/UNKNOWN/Map Error"},
                      matched.Rows.Cast(Of DataRow).Select(Function(r) r("ExtFundCode") & "/" & r("ExtStockCode") & "/" & r("MatchStatusDesc")).ToArray())
-        Assert.Equal(-1000D, CDec(matched.Select("ExtFundCode = 'EXTFUND02'")(0)("DiffCheck")))
+        Assert.Equal({"Malayan Banking Berhad 10000", "Tenaga Nasional Berhad 19500"},
+                     matched.Select("MatchStatusDesc <> 'Map Error'", "ExtFundCode").Select(Function(r) r("StockName") & " " & CDec(r("AdjUFV")).ToString("0")).ToArray())
+        Assert.Equal(-500D, CDec(matched.Select("ExtFundCode = 'EXTFUND02'")(0)("DiffCheck")))
     End Sub
 
 End Class

@@ -7,12 +7,13 @@ Public Class StoppedJobsETests
 
     ' PORTFOLIO > Transaction > Others > Ad Hoc SOD EOD Process: the process type picked from its list
     ' lists its scripts, and Run runs them; a script list made in the process type's setting (the
-    ' look-up's Redo button, editing opened with Ctrl+S) is saved and listed for that type.
+    ' look-up's Redo button, editing opened with Ctrl+S) from the end of day scripts offered is saved
+    ' and listed for that type.
     <Fact>
     Public Sub AdHocProcessListsAndRunsTheScriptsOfItsType()
         SignIn()
         Dim uc As New UcRPSODEODScr("ADHOC") With {.Name = "UcRPSODEODScr"}
-        Dim listed As List(Of String) = Nothing, completed As List(Of String) = Nothing, madeList As List(Of String) = Nothing
+        Dim listed As List(Of String) = Nothing, completed As List(Of String) = Nothing, madeList As List(Of String) = Nothing, offered As List(Of String) = Nothing
         AppServer.Store.Delete("pBoAAASODEODAdHocSdf", "qProcessTypeID", "PT02")
         OpenTab(uc, "Ad Hoc SOD EOD",
                 Sub()
@@ -25,6 +26,7 @@ Public Class StoppedJobsETests
                                                           Dim type As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbProcessTypeID")
                                                           PickFromList(f, "cmbProcessTypeID", "PT02")
                                                           GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(type, {New KeyEventArgs(Keys.Control Or Keys.S)})
+                                                          offered = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(f, "gcScriptList"), "qScriptID")
                                                           Dim scripts As GridView = CType(Find(Of DevExpress.XtraGrid.GridControl)(f, "gcScriptList").MainView, GridView)
                                                           scripts.FocusedRowHandle = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(f, "gcScriptList"), "qScriptID").IndexOf("P12EOD01")
                                                           Press(f, "btnAdd")
@@ -37,6 +39,8 @@ Public Class StoppedJobsETests
         Assert.Equal({"P12EOD01"}, listed.ToArray())
         Assert.Equal({"True"}, completed.ToArray())
         Assert.Contains("ADHOC SODOED Completed", Messages)
+        ' the setting offers the end of day scripts only
+        Assert.Equal({"P12EOD01"}, offered.ToArray())
         Assert.Equal({"P12EOD01"}, madeList.ToArray())
         Dim saved As DataRow = Assert.Single(AppServer.Store.Table("pBoAAASODEODAdHocSdf").Select("qProcessTypeID = 'PT02'"))
         Assert.Equal(1, CInt(saved("Sequence")))

@@ -6,7 +6,7 @@ Namespace RS_MatchingEngine
             Inherits FendarenDataTable(Of spGetPortHoldingMatchRow)
 
             Public Sub New()
-                MyBase.New("spGetPortHoldingMatch", "MatchStatus", GetType(String), "ExtFundCode", GetType(String), "ExtStockCode", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "ExtUFV", GetType(Decimal), "DiffCheck", GetType(Decimal))
+                MyBase.New("spGetPortHoldingMatch", "MatchStatus", GetType(String), "ExtFundCode", GetType(String), "ExtStockCode", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "ExtUFV", GetType(Decimal), "DiffCheck", GetType(Decimal), "AdjUFV", GetType(Decimal), "StockName", GetType(String), "qProductType", GetType(String))
             End Sub
 
             Public Function NewspGetPortHoldingMatchRow() As spGetPortHoldingMatchRow

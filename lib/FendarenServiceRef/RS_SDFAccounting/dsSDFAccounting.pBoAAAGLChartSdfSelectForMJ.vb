@@ -6,7 +6,7 @@ Namespace RS_SDFAccounting
             Inherits FendarenDataTable(Of pBoAAAGLChartSdfSelectForMJRow)
 
             Public Sub New()
-                MyBase.New("pBoAAAGLChartSdfSelectForMJ", "qGLCode", GetType(String))
+                MyBase.New("pBoAAAGLChartSdfSelectForMJ", "qGLCode", GetType(String), "Description", GetType(String))
             End Sub
 
             Public Function NewpBoAAAGLChartSdfSelectForMJRow() As pBoAAAGLChartSdfSelectForMJRow

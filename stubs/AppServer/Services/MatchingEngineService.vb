@@ -126,7 +126,7 @@ Namespace Services
         End Sub
 
         Public Function GetPortHoldingMatchByCP(ByVal ValueDate As Date, ByVal qCPCode As String, ByVal qFundCode As String) As DsProGenBo.spGetPortHoldingMatchDataTable Implements IMatchingEngineService.GetPortHoldingMatchByCP
-            Return HoldingMatch(New DsProGenBo.spGetPortHoldingMatchDataTable, qCPCode, qFundCode)
+            Return HoldingMatch(New DsProGenBo.spGetPortHoldingMatchDataTable, ValueDate, qCPCode, qFundCode)
         End Function
 
         Public Sub UpdatePHMTrn(ByVal dt As DsProGenBo.BoAAAPHMTrnDataTable) Implements IMatchingEngineService.UpdatePHMTrn

@@ -43,7 +43,10 @@ Namespace Services
         End Function
 
         Public Function GetBankAccByPaymentEntity(ByVal PaymentEntityLoc As String, ByVal PaymentEntityFor As String) As dsSDFAccounting.paaAAABankAccountSdfSelectByPaymentEntityDataTable Implements ISDFAccoutingService.GetBankAccByPaymentEntity
-            Return FilteredFrom("aaAAABankAccountSdf", New dsSDFAccounting.paaAAABankAccountSdfSelectByPaymentEntityDataTable)
+            ' The bank accounts of either payment entity of the fund (local and foreign).
+            Dim result As dsSDFAccounting.paaAAABankAccountSdfSelectByPaymentEntityDataTable = FilteredFrom("aaAAABankAccountSdf", New dsSDFAccounting.paaAAABankAccountSdfSelectByPaymentEntityDataTable, "PaymentEntity", PaymentEntityLoc)
+            If Not Same(PaymentEntityFor, PaymentEntityLoc) Then FilteredFrom("aaAAABankAccountSdf", result, "PaymentEntity", PaymentEntityFor)
+            Return result
         End Function
 
         Public Function GetBankAccByPK(ByVal BankAccNo As String, ByVal CPCode As String, ByVal PaymentEntity As String, ByVal CurrencyCode As String) As dsSDFAccounting.aaAAABankAccountSdfDataTable Implements ISDFAccoutingService.GetBankAccByPK
@@ -95,7 +98,14 @@ Namespace Services
         End Function
 
         Public Function GetGLChartForMJ_Search(ByVal FundCode As String, ByVal Currency As String, ByVal KeyValue As String) As dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable Implements ISDFAccoutingService.GetGLChartForMJ_Search
-            Return FilteredFrom("BoAAAGLChartSdf", New dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable, "qFundCode", FundCode)
+            ' The fund's GL codes whose code or description holds the key typed.
+            Dim result As dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable = FilteredFrom("BoAAAGLChartSdf", New dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable, "qFundCode", FundCode)
+            Dim key As String = If(KeyValue, "").Trim()
+            For Each row As DataRow In result.Select()
+                If (If(Text(row("qGLCode")), "") & " " & If(Text(row("Description")), "")).IndexOf(key, StringComparison.OrdinalIgnoreCase) < 0 Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetGLMapLibCode(ByVal Substring As String) As dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable Implements ISDFAccoutingService.GetGLMapLibCode

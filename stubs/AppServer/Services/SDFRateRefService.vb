@@ -45,7 +45,17 @@ Namespace Services
         End Function
 
         Public Function GetExchgRateByFundStock(ByVal AccountingDate As Date, ByVal FundCode As String, ByVal CurrencyCode As String, ByVal arg3 As Integer) As dsSDFRateRef.aaAAACurrencyRateSdfDataTable Implements ISDFRateRefService.GetExchgRateByFundStock
-            Return Filtered(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, "qFundCode", FundCode)
+            ' The rate of the currency (a capital stock's currency where the code names one) in the fund's
+            ' currency, the last stored on or before the accounting date; none where the two are one (the
+            ' screen then shows 1).
+            Dim currency As String = Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", CurrencyCode)
+            If currency = "" Then currency = CurrencyCode
+            Dim pair As Object() = {"qCommodityCurrID", currency, "qPriceCurrID", Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", FundCode)}
+            Dim rates As dsSDFRateRef.aaAAACurrencyRateSdfDataTable = RowsWhere(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, Function(r) Matches(r, pair) AndAlso InRange(r, "CurrencyDate", Date.MinValue, AccountingDate), "CurrencyDate DESC")
+            Do While rates.Rows.Count > 1
+                rates.Rows.RemoveAt(1)
+            Loop
+            Return rates
         End Function
 
         Public Function GetIndexSDF() As dsSDFRateRef.BoAAAIndexSdfDataTable Implements ISDFRateRefService.GetIndexSDF

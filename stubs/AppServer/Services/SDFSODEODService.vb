@@ -98,7 +98,7 @@ Namespace Services
         End Function
 
         Public Function GetScriptByRootID(ByVal arg0 As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetScriptByRootID
-            Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable)
+            Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable, "RootScriptID", arg0)
         End Function
 
         Public Function GetSODEODProcessTypeDesc(ByVal ProcessTypeID As String) As dsSDFSODEOD.BoAAASODEODProcessTypeSdfDataTable Implements ISDFSODEODService.GetSODEODProcessTypeDesc
