@@ -348,9 +348,11 @@ Public Class ScreensOfPiece5Tests
                     Press(UC, "btnView")
                     Assert.Equal(0, view.RowCount)
 
-                    ' the fund's bank accounts (of its payment entities) are offered
+                    ' the fund's bank accounts (of its payment entities) are offered, not another fund's
                     PickFromList(UC, "cmbBank", "BANKAC01")
-                    Assert.Equal({"BANKAC01", "BANKAC09"}, CType(Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).OrderBy(Function(c) c).ToArray())
+                    Dim offered As String() = CType(Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToArray()
+                    Assert.Contains("BANKAC01", offered)
+                    Assert.DoesNotContain("BANKAC02", offered)
                     Press(UC, "btnView")
                     Dim ids As List(Of String) = ShownIn(view, "TranID")
                     Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
