@@ -51,10 +51,11 @@ Namespace Services
             Dim currency As String = Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", CurrencyCode)
             If currency = "" Then currency = CurrencyCode
             Dim pair As Object() = {"qCommodityCurrID", currency, "qPriceCurrID", Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", FundCode)}
-            Dim rates As dsSDFRateRef.aaAAACurrencyRateSdfDataTable = RowsWhere(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, Function(r) Matches(r, pair) AndAlso InRange(r, "CurrencyDate", Date.MinValue, AccountingDate), "CurrencyDate DESC")
-            Do While rates.Rows.Count > 1
-                rates.Rows.RemoveAt(1)
-            Loop
+            Dim rates As dsSDFRateRef.aaAAACurrencyRateSdfDataTable = RowsWhere(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, Function(r) Matches(r, pair) AndAlso InRange(r, "CurrencyDate", Date.MinValue, AccountingDate))
+            Dim latest As DataRow = rates.Rows.Cast(Of DataRow).OrderByDescending(Function(r) CDate(r("CurrencyDate"))).FirstOrDefault()
+            For Each row As DataRow In rates.Rows.Cast(Of DataRow).Where(Function(r) r IsNot latest).ToArray()
+                rates.Rows.Remove(row)
+            Next
             Return rates
         End Function
 
