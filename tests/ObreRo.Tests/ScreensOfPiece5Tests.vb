@@ -336,7 +336,8 @@ Public Class ScreensOfPiece5Tests
     End Sub
 
     ' CASH > Bank Book: View lists the fund's movements on the chosen bank account between the dates chosen,
-    ' with the running balance; with no bank account chosen nothing is listed.
+    ' with the running balance; with no bank account chosen nothing is listed; the bank account look-up
+    ' offers the fund's accounts.
     <Fact>
     Public Sub BankBookListsTheMovementsWithARunningBalance()
         SignIn()
@@ -348,7 +349,11 @@ Public Class ScreensOfPiece5Tests
                     Press(UC, "btnView")
                     Assert.Equal(0, view.RowCount)
 
-                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue("BANKAC01")
+                    ' the fund's bank accounts (of its payment entities) are offered, not another fund's
+                    PickFromList(UC, "cmbBank", "BANKAC01")
+                    Dim offered As String() = CType(Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToArray()
+                    Assert.Contains("BANKAC01", offered)
+                    Assert.DoesNotContain("BANKAC02", offered)
                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpStartDate").DateTime = New Date(2026, 12, 1)
                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpEndDate").DateTime = New Date(2026, 12, 15)
                     Press(UC, "btnView")
