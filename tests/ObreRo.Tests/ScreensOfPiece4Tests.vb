@@ -145,16 +145,40 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal("admin", CStr(saved(0)("KeyInBy")))
     End Sub
 
+    ' EQUITY > Order: the broker columns are headed with the user's favourite brokers; by fund manager
+    ' MANAGE01 the manager's funds are listed, and 2,000 units of 5347 at 13 keyed for FUND01 with
+    ' the first broker are saved as the fund's order.
     <Fact>
-    Public Sub OrderScreenHeadsItsBrokerColumnsWithTheUsersFavouriteBrokers()
+    Public Sub OrderScreenHeadsItsBrokerColumnsWithTheUsersFavouriteBrokersAndSavesAManagersOrder()
         SignIn()
+        Dim before As String() = AppServer.Store.Table("FoEqtPositionTrn").Select().Select(Function(r) Convert.ToString(r("qStkTrnID"))).ToArray()
+        Dim funds As List(Of String) = Nothing
         Dim screen As New UcRSOrderMultiFund
         OpenTab(screen, "Order", Sub()
                                      Dim grid As GridView = View(screen, "GridStockMain")
                                      Assert.Equal("BRK01", grid.Columns("Broker1").Caption)
                                      Assert.Equal("TRU01", grid.Columns("Broker5").Caption)
+                                     Find(Of CheckedComboBoxEdit)(screen, "ChkCmbMng").EditValue = "'MANAGE01'"
+                                     funds = ListedIn(Find(Of GridControl)(screen, "GridStockMain"), "qFundCode")
+                                     Find(Of ComboBoxEdit)(screen, "CmbBuySell").SelectedIndex = 0
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbExchange").SetMyValue("KLSE")
+                                     UiDriver.PickFromList(screen, "CmbSec", "5347", Controls.ButtonPredefines.Combo)
+                                     Dim security As LookUpEdit = Find(Of LookUpEdit)(screen, "CmbSec")
+                                     security.ShowPopup()
+                                     security.ClosePopup()
+                                     Find(Of TextEdit)(screen, "TxtPrice").Text = "13"
+                                     grid.SetRowCellValue(FindRow(grid, "qFundCode", "FUND01"), "Broker1", 2000)
+                                     Press(screen, "BtnRsSave")
                                  End Sub)
-        Assert.Empty(Messages)
+        Dim saved As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select().Where(Function(r) Not before.Contains(Convert.ToString(r("qStkTrnID")))).ToArray()
+        Dim orders As String() = saved.Select(Function(r) String.Join("/", r("qFundCode"), r("qStockCode"), r("qTrnCode"), CDec(r("OrderQty")).ToString("0"), CDec(r("OrderPrice")).ToString("0.##"), r("qCPCode"), r("qManagerCode"))).ToArray()
+        ' the order would be listed by the allocation and order screens of 5347
+        For Each row As DataRow In saved
+            row.Table.Rows.Remove(row)
+        Next
+        Assert.Equal({"FUND01", "FUND02"}, funds)
+        Assert.Equal({Class_EN_US.Str_SuccessfullySaved_Order}, Messages.ToArray())
+        Assert.Equal({"FUND01/5347/SP/2000/13/BRK01/MANAGE01"}, orders)
     End Sub
 
     <Fact>

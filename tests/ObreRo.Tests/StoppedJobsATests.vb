@@ -7,7 +7,8 @@ Public Class StoppedJobsATests
 
     ' EQUITY > Stock Allocation: the order group picked from the stock's order list is loaded with
     ' its funds; the broker keyed in is taken for every fund (each has it on the stock's exchange),
-    ' and the allocation of the units done is saved to the orders.
+    ' and the allocation of the units done is saved to the orders. FUND02's 8,000 units (68,000)
+    ' pass its equity limit of 50,000: saved on Yes at the breach, with the limit it breaches.
     <Fact>
     Public Sub StockAllocationTakesTheBrokerForEveryFundAndSavesTheAllocation()
         SignIn()
@@ -15,7 +16,7 @@ Public Class StoppedJobsATests
         Dim group As String = "GRP" & stock
         AppServer.Store.Insert("aaAAASecuritySdf", "qStockCode", stock, "StockName", "Allocation test equity", "qProductType", "EQT", "StockCurrency", "MYR", "Exchange", "KLSE", "Inactive", "0")
         AppServer.Store.Insert("aaEqtSecurityPdf", "qStockCode", stock, "qEqtLink", stock, "Exchange", "KLSE")
-        For Each order In {New With {.Fund = "FUND01", .Qty = "3000"}, New With {.Fund = "FUND02", .Qty = "2000"}}
+        For Each order In {New With {.Fund = "FUND01", .Qty = "3000"}, New With {.Fund = "FUND02", .Qty = "8000"}}
             AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", group & order.Fund, "qOrderID", "ORD" & stock & order.Fund, "qInstructionID", "N/A", "OrderGrpID", group, "qTrnCode", "SP", "qManagerCode", "MGR01", "qFundCode", order.Fund, "qStockCode", stock,
                                    "SettCurrency", "MYR", "TradeDate", New Date(2026, 12, 10), "SettleDate", New Date(2026, 12, 14), "ValueDate", New Date(2026, 12, 14), "CustodianCode", "CUST01", "qCPCode", "BRK02", "MarriedDeal", "N", "MarriedBroRate", "0", "ExchgRateSF", "1", "OrderQty", order.Qty, "OrderPrice", "8.5", "OrderMV", CDbl(order.Qty) * 8.5, "OrderCost", CDbl(order.Qty) * 8.5,
                                    "AlloQty", "0", "AlloPrice", "0", "OtherFee", "0", "Uploaded", "A", "OmgeoFlag", "M", "ErrDesc", "", "Remark", "Allocation test", "Inactive", "0")
@@ -36,7 +37,8 @@ Public Class StoppedJobsATests
                                           Dim broker = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "CmbBroker")
                                           broker.SetMyValue("BRK02")
                                           GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(broker, {EventArgs.Empty})
-                                          Find(Of TextEdit)(uc, "TxtTotalUnitDone").Text = "5000"
+                                          Find(Of TextEdit)(uc, "TxtTotalUnitDone").Text = "11000"
+                                          Answers.Enqueue(DialogResult.Yes)
                                           Press(uc, "BtnRsAlloSave")
                                       End Sub)
         Assert.Equal({"FUND01", "FUND02"}, loaded.OrderBy(Function(f) f).ToArray())
@@ -45,12 +47,15 @@ Public Class StoppedJobsATests
         Dim saved As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = '" & group & "'", "qFundCode")
         Dim allocated As Double() = saved.Select(Function(r) CDbl(r("AlloQty"))).ToArray()
         Dim brokers As String() = saved.Select(Function(r) CStr(r("qCPCode"))).ToArray()
+        Dim breaches As DataRow() = AppServer.Store.Table("_FoAAABreachDetailTrn").Select("qStockCode = '" & stock & "'")
+        Dim breached As String() = breaches.Select(Function(r) String.Join("/", r("qFundCode"), r("LimitType"), CDec(r("RuleMax")).ToString("0"), CDec(r("OrderUsed")).ToString("0"))).ToArray()
         ' the allocated orders of this test's stock would be listed by the broker confirmation and order screens
-        For Each row As DataRow In saved.Concat(AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & stock & "'")).Concat(AppServer.Store.Table("aaEqtSecurityPdf").Select("qStockCode = '" & stock & "'"))
+        For Each row As DataRow In saved.Concat(AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & stock & "'")).Concat(AppServer.Store.Table("aaEqtSecurityPdf").Select("qStockCode = '" & stock & "'")).Concat(breaches).Concat(AppServer.Store.Table("_FoAAABreachAprTrn").Select("qStockCode = '" & stock & "'"))
             row.Table.Rows.Remove(row)
         Next
-        Assert.Equal({3000.0, 2000.0}, allocated)
+        Assert.Equal({3000.0, 8000.0}, allocated)
         Assert.All(brokers, Sub(b) Assert.Equal("BRK02", b))
+        Assert.Equal({"FUND02/EQUITY/50000/68000"}, breached)
     End Sub
 
 End Class

@@ -210,6 +210,11 @@ Namespace Services
         End Function
 
         Public Function GetExchangeRateMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal BuySell As String, ByVal DtTradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateMultiFund
+            ' Each fund's row gets the rate of the stock's currency to the fund's: the store keeps no
+            ' rates, so 1, as UtilityService.GetExchangeRate answers.
+            For Each row As DataRow In DT.Rows
+                If row.RowState <> DataRowState.Deleted Then row("ERate") = 1
+            Next
             Return DT
         End Function
 
@@ -365,43 +370,105 @@ Namespace Services
         End Function
 
         Public Function GetFundsByFundGrp(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByFundGrp
-            Return Listing("aaAAAFundSdf")
+            Return OrderFunds(FundsOf("FG", ChkCmbMng))
         End Function
 
         Public Function GetFundsByManager(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByManager
-            Return Listing("aaAAAFundSdf")
+            Return OrderFunds(FundsOf("F", ChkCmbMng))
         End Function
 
         Public Function GetFundsByStrategy(ByVal ChkCmbMng As String) As DataTable Implements IRadarStockService.GetFundsByStrategy
-            Return Listing("aaAAAFundSdf")
+            Return OrderFunds(FundsOf("S", ChkCmbMng))
+        End Function
+
+        ' The active funds of the managers (mode F), fund groups (FG) or strategies (S) named in a
+        ' list of quoted codes such as 'MANAGE01', 'MANAGE02'; where no stored strategy is named,
+        ' every fund that follows a strategy.
+        Private Function FundsOf(ByVal mode As String, ByVal codeList As String) As DataRow()
+            Dim codes As String() = If(codeList, "").Split(","c).Select(Function(c) c.Trim().Trim("'"c).Trim()).Where(Function(c) c <> "").ToArray()
+            Dim funds As IEnumerable(Of DataRow) = Table("aaAAAFundSdf").Select().Where(Function(f) Num(f("Inactive")) = 0)
+            Select Case mode
+                Case "F"
+                    Return funds.Where(Function(f) codes.Contains(Text(f("qManagerCode")), StringComparer.OrdinalIgnoreCase)).ToArray()
+                Case "FG"
+                    Dim assigned As String() = Table("aaAAAFundGrpAssignSdf").Select().Where(Function(a) codes.Contains(Text(a("qFundGrpCode")), StringComparer.OrdinalIgnoreCase)).Select(Function(a) Text(a("qFundCode"))).ToArray()
+                    Return funds.Where(Function(f) assigned.Contains(Text(f("qFundCode")), StringComparer.OrdinalIgnoreCase)).ToArray()
+                Case Else
+                    Dim strategies As String() = codes.Where(Function(c) Find("qStrategyCode", "aaAAAStrategySdf", "qStrategyCode", c) IsNot Nothing).ToArray()
+                    Return funds.Where(Function(f) Text(f("qStrategyCode")) <> "" AndAlso (strategies.Length = 0 OrElse strategies.Contains(Text(f("qStrategyCode")), StringComparer.OrdinalIgnoreCase))).ToArray()
+            End Select
+        End Function
+
+        ' The funds as the multi-fund order screen lists them, one row a fund: its manager, name,
+        ' currency and value (its latest NAV), no instruction yet (N/A) and the order figures at 0.
+        ' The stock's veto, rate, limit and holding come once a stock is picked (GetVetoMultiFund,
+        ' GetExchangeRateMultiFund, GetLatestLimitEngine).
+        Private Function OrderFunds(ByVal funds As DataRow()) As DataTable
+            Dim result As New DataTable("FundsForOrder")
+            For Each column As String In {"qManagerCode", "qFundCode", "FundName", "FundCurrency", "Veto", "InstructionID", "Remark"}
+                result.Columns.Add(column, GetType(String))
+            Next
+            Dim figures As String() = {"FundValue", "ERate", "RuleMax", "Threshold", "CurrentHolding", "FreezeHolding", "CPercent", "TPercent", "Quantity", "BuySell", "Broker1", "Broker2", "Broker3", "Broker4", "Broker5", "GrossProceed"}
+            For Each column As String In figures
+                result.Columns.Add(column, GetType(Double))
+            Next
+            For Each fund As DataRow In funds
+                Dim row As DataRow = result.NewRow()
+                For Each column As String In figures
+                    row(column) = 0
+                Next
+                Dim fundCode As String = Text(fund("qFundCode"))
+                row("qManagerCode") = Text(fund("qManagerCode"))
+                row("qFundCode") = fundCode
+                row("FundName") = Text(fund("FundName"))
+                row("FundCurrency") = Text(fund("FundCurrency"))
+                row("Veto") = ""
+                row("InstructionID") = "N/A"
+                row("Remark") = ""
+                row("FundValue") = LatestNav(fundCode)
+                row("ERate") = 1
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal arg2 As String, ByVal Exchange As String) As DataTable Implements IRadarStockService.GetFundValidBrokers
-            ' One row for the fund asked: FundCode, then whether each of the user's five favourite
-            ' brokers (Broker1..5) is a counterparty that deals (type 1 broker or 3 bank).
+            ' One row a fund asked for: the fund FMC (arg2 C), or the funds of the managers (F), fund
+            ' groups (FG) or strategies (S) FMC names; FundCode, then whether each of the user's five
+            ' favourite brokers (Broker1..5) is a counterparty that deals (type 1 broker or 3 bank).
             Dim result As New DataTable("ValidBroker")
             result.Columns.Add("FundCode", GetType(String))
-            Dim row As DataRow = result.NewRow()
-            row("FundCode") = FMC
             Dim fav As DataRow = Table("_FoEqtFavBrokerPdf").Select("U_ID = '" & U_ID.Replace("'", "''") & "'").FirstOrDefault()
+            Dim valid As New List(Of Object)
             For i As Integer = 1 To 5
                 result.Columns.Add("Broker" & i, GetType(Boolean))
                 Dim broker As String = If(fav Is Nothing, "", Text(fav("Broker" & i)))
-                row(i) = {"1", "3"}.Contains(Find("qCPType", "aaAAACounterPartySdf", "qCPCode", broker))
+                valid.Add({"1", "3"}.Contains(Find("qCPType", "aaAAACounterPartySdf", "qCPCode", broker)))
             Next
-            result.Rows.Add(row)
+            Dim funds As String() = If({"F", "FG", "S"}.Contains(arg2), FundsOf(arg2, FMC).Select(Function(f) Text(f("qFundCode"))).ToArray(), {FMC})
+            For Each fundCode As String In funds
+                result.Rows.Add({CObj(fundCode)}.Concat(valid).ToArray())
+            Next
             Return result
         End Function
 
         Public Function GetLatestLimitEngine(ByVal BS As String, ByVal arg1 As String, ByVal OrderPrice As Double, ByVal Stock As String, ByVal DT As DataTable, ByVal SaveCheck As Boolean, ByVal arg6 As Boolean) As DataTable Implements IRadarStockService.GetLatestLimitEngine
-            ' Each fund's row gets the room left under the fund's limit for the stock as RuleMax, in
-            ' units at the order price (unlimited without a limit rule).
+            ' Each fund's row gets the room left under the fund's limit for the stock as RuleMax (and
+            ' Threshold), in units at the order price (unlimited without a limit rule), the fund's
+            ' holding of the stock and its weight in the fund's NAV at the stock's last price (CPercent).
             If Not DT.Columns.Contains("qFundCode") OrElse Not DT.Columns.Contains("RuleMax") Then Return DT
             For Each row As DataRow In DT.Rows
                 If row.RowState = DataRowState.Deleted Then Continue For
+                Dim fundCode As String = Text(row("qFundCode"))
                 Dim hasRule As Boolean, ruleMax As Double
-                Dim room As Double = AvailableLimit(Text(row("qFundCode")), Stock, 0, hasRule, ruleMax)
+                Dim room As Double = AvailableLimit(fundCode, Stock, 0, hasRule, ruleMax)
                 row("RuleMax") = If(hasRule AndAlso OrderPrice > 0, room / OrderPrice, room)
+                row("Threshold") = row("RuleMax")
+                Dim holding As Double = GetPoolRTCCurrentHolding(fundCode, Stock)
+                Dim nav As Double = LatestNav(fundCode)
+                row("CurrentHolding") = holding
+                row("CPercent") = If(nav = 0, 0, Math.Round(holding * GetSingleStockPriceSingleFund(Stock, fundCode) / nav * 100, 4))
             Next
             Return DT
         End Function
@@ -424,11 +491,47 @@ Namespace Services
         End Function
 
         Public Function GetLimitBreachesMultiFund(ByVal DT As DataTable, ByVal Stock As String, ByVal Tran As String, ByVal FinalPrice As String, ByVal arg4 As String) As DataTable Implements IRadarStockService.GetLimitBreachesMultiFund
-            Return DT
+            ' Each fund's row orders the units of its broker columns (an order) or its Quantity (an
+            ' allocation) of the stock at the final price.
+            Return LimitBreaches(DT, Nothing, Stock, Num(FinalPrice), If(DT.Columns.Contains("Broker1"), {"Broker1", "Broker2", "Broker3", "Broker4", "Broker5"}, {"Quantity"}))
         End Function
 
         Public Function GetLimitBreachesSingleFund(ByVal DT As DataTable, ByVal FundCode As String) As DataTable Implements IRadarStockService.GetLimitBreachesSingleFund
-            Return DT
+            ' Each stock's row orders its OrderQty for the fund at the row's price.
+            Return LimitBreaches(DT, FundCode, Nothing, 0, {"OrderQty"})
+        End Function
+
+        ' The breaches of the fund's limit rules the orders of the rows would make: one row a rule
+        ' that the fund's working orders (LimitStore.BreachDetails) and the order's value (its units
+        ' at the price, over the row's ERate) exceed, as the breach details list them: the fund
+        ' (Code, Name), the limit type, the stock's attribute under it, the limit (RuleMax), its
+        ' threshold and the amount the fund would reach (OrderAmount). Rows with no units order
+        ' nothing. The fund or stock not given is the row's own; with the fund given, so is the price.
+        Private Function LimitBreaches(ByVal DT As DataTable, ByVal fundCode As String, ByVal stockCode As String, ByVal price As Double, ByVal unitColumns As String()) As DataTable
+            Dim result As New DataTable("LimitBreaches")
+            For Each column As String In {"Code", "Name", "LimitType", "Attribute"}
+                result.Columns.Add(column, GetType(String))
+            Next
+            For Each column As String In {"RuleMax", "Threshold", "OrderAmount"}
+                result.Columns.Add(column, GetType(Double))
+            Next
+            For Each row As DataRow In DT.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
+                Dim units As Double = unitColumns.Where(Function(c) DT.Columns.Contains(c)).Sum(Function(c) Num(row(c)))
+                If units <= 0 Then Continue For
+                Dim fund As String = If(fundCode, Text(row("qFundCode")))
+                Dim stock As String = If(stockCode, Text(row("qStockCode")))
+                Dim rate As Double = If(DT.Columns.Contains("ERate") AndAlso Num(row("ERate")) > 0, Num(row("ERate")), 1)
+                Dim amount As Double = units * If(fundCode Is Nothing, price, Num(row("Price"))) / rate
+                For Each breach As DataRow In BreachDetails(Nothing, fund, stock, amount).Rows
+                    Dim limitType As String = Text(breach("LimitType"))
+                    Dim attribute As DataRow = StoreRows("_Limit_StockAttribute", "qStockCode", stock, "LimitType", limitType).Rows.Cast(Of DataRow)().FirstOrDefault()
+                    result.Rows.Add(fund, Desc("FundName", "aaAAAFundSdf", "qFundCode", fund), limitType, If(attribute Is Nothing, "", Text(attribute("Attribute"))),
+                                    breach("RuleMax"), breach("Threshold"), Num(breach("OrderUsed")) + Num(breach("OrderAmount")))
+                Next
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetManualByEventID(ByVal qEvtID As String) As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable Implements IRadarStockService.GetManualByEventID
@@ -626,6 +729,13 @@ Namespace Services
         End Function
 
         Public Function GetVetoMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal arg2 As Boolean) As DataTable Implements IRadarStockService.GetVetoMultiFund
+            ' Each fund's row gets "True" where the fund may deal in the stock, else "False - " and
+            ' the veto's reason.
+            For Each row As DataRow In DT.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
+                Dim vetoError As String = ""
+                row("Veto") = If(Veto(Text(row("qFundCode")), Sec, vetoError), "True", "False - " & vetoError)
+            Next
             Return DT
         End Function
 
