@@ -109,10 +109,6 @@ Partial Public Class UcRBBondTransaction
             dtpValueDate.DateTime = DTgrid(0).Item("ValueDate")
             dtpDealDate.DateTime = DTgrid(0).Item("TradeDate")
             dtpAccDate.DateTime = dtpDealDate.DateTime
-            ' The service result is multiplied by the total face value and divided by 100, then
-            ' rounded to 2 places away from zero. Example: 1.25 on a face of 200,000 gives
-            ' 2,500.00.
-            calcAccInt.Value = Math.Round(FendarenServices.RadarBondService.GetBndAccrInterest(dtpValueDate.DateTime, dtpLCD.DateTime, dtpNCD.DateTime, CalcCoupon.Value, txtFrequency.Text, txtExcelBasis.Text, Nothing, Nothing, dtpMaturityDt.DateTime, FendarenCommonLib.ClassCommonLib.ConvertStrToDate("1-Jan-1999"), dtIssueDate) * calcTtlFaceValue.Value / 100, 2, MidpointRounding.AwayFromZero)
             For k = 0 To DTgrid.Rows.Count - 1
                 ' Face, accrued, proceeds and units are shown as magnitudes, so buy or sell comes
                 ' only from the tran mode set above.
@@ -137,6 +133,10 @@ Partial Public Class UcRBBondTransaction
             Next
 
             TxtTotalFaceValue.Text = dTotalFaceVal
+            ' The service result is multiplied by the total face value and divided by 100, then
+            ' rounded to 2 places away from zero. Example: 1.25 on a face of 200,000 gives
+            ' 2,500.00.
+            calcAccInt.Value = Math.Round(FendarenServices.RadarBondService.GetBndAccrInterest(dtpValueDate.DateTime, dtpLCD.DateTime, dtpNCD.DateTime, CalcCoupon.Value, txtFrequency.Text, txtExcelBasis.Text, Nothing, Nothing, dtpMaturityDt.DateTime, FendarenCommonLib.ClassCommonLib.ConvertStrToDate("1-Jan-1999"), dtIssueDate) * calcTtlFaceValue.Value / 100, 2, MidpointRounding.AwayFromZero)
 
             LoadCmbCtrl(cmbCounterParty, DTgrid(0).Item("qCPCode"))
             cmbCounterParty.Text = DTgrid(0).Item("qCPCode").ToString

@@ -312,8 +312,11 @@ Public Module Store
         Dim joinWord As String = "\s(?:inner\s+|left\s+(?:outer\s+)?)?join\s"
         Dim parts As String() = Regex.Split(name, joinWord, RegexOptions.IgnoreCase)
         Dim kinds As MatchCollection = Regex.Matches(name, joinWord, RegexOptions.IgnoreCase)
-        ' The table function listing a company's funds reads the fund table (the sample funds carry no company).
-        If Regex.IsMatch(name, "^(dbo\.)?fn_GetFundListByCompany\('[^']*'\)$", RegexOptions.IgnoreCase) Then Return Table("aaAAAFundSdf")
+        ' A table function (the company's or the user's fund list) is read by the SQL engine, which maps the server's functions.
+        If Regex.IsMatch(name, "^(dbo\.)?\w+\('(?:[^']|'')*'\)$") Then
+            Dim rows As DataSet = SqlEngine.Run("SELECT * FROM " & name)
+            Return If(rows.Tables.Count > 0, rows.Tables(0), New DataTable())
+        End If
         ' A derived table, (SELECT [DISTINCT] columns FROM tables [WHERE condition]) AS name, reads its
         ' tables (joined; word aliases read as letters), keeps the rows the condition holds for (ignored
         ' where it cannot be read) and with DISTINCT each set of its columns once.

@@ -106,7 +106,8 @@ Public Class CashAndBondScreensTests
     ' saves nothing; the financial institution and money market type are picked from their lists, and
     ' the settlement currency left gives the fund's custodian for it and its fee; a back-dated
     ' placement works out its interest (1,000,000 at 3.65% for 30 days of a 365-day year) and,
-    ' answered Yes, reaches the server with it and the screen is cleared.
+    ' answered Yes, reaches the server with it and the screen is cleared; Edit lists the fund's deals
+    ' of that trade date, and the deal picked loads again for update.
     <Fact>
     Public Sub CashDealEntryWorksOutTheInterestOfABackDatedPlacementAndSavesIt()
         SignIn()
@@ -114,6 +115,7 @@ Public Class CashAndBondScreensTests
         Dim remark As String = "S5A placement " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim onOpen As String() = Nothing, afterEmptySave As String() = Nothing, interest As String = Nothing, amountAfter As String = Nothing
         Dim fiListed As Integer = 0, mmTypes As String() = Nothing, custodian As String = Nothing
+        Dim listedFunds As List(Of String) = Nothing, listedDates As List(Of String) = Nothing, listedIds As List(Of String) = Nothing, reloaded As String = Nothing
         OpenTab(uc, "Placement Entry", Sub()
                                            onOpen = Messages.ToArray()
                                            Press(uc, "btnSave")
@@ -138,6 +140,21 @@ Public Class CashAndBondScreensTests
                                            Answers.Enqueue(DialogResult.Yes)
                                            Press(uc, "btnSave")
                                            amountAfter = Find(Of TextEdit)(uc, "txtAmount").Text
+                                           WhenShown(Of ObreRo.FormRPCashTranListing)(Sub(f)
+                                                                                          Find(Of DateEdit)(f, "dtTradeDate").DateTime = bizDate.AddDays(-30)
+                                                                                          Find(Of LookUpEdit)(f, "cmbFundCode").EditValue = "FUND01"
+                                                                                          Press(f, "btnList")
+                                                                                          Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcCshTrn")
+                                                                                          listedFunds = ListedIn(grid, "qFundCode")
+                                                                                          listedDates = ListedIn(grid, "TradeDate").Select(Function(d) CDate(d).ToString("yyyy-MM-dd")).ToList()
+                                                                                          listedIds = ListedIn(grid, "qEventTrxID")
+                                                                                          Dim view = ViewOf(f, "gcCshTrn")
+                                                                                          view.FocusedRowHandle = ShownIn(view, "Remarks").IndexOf(remark)
+                                                                                          view.SelectRow(view.FocusedRowHandle)
+                                                                                          Press(f, "btnEdit")
+                                                                                      End Sub)
+                                           Press(uc, "btnEdit")
+                                           reloaded = String.Join(" ", Find(Of TextEdit)(uc, "txtTrnID").Text, Find(Of TextEdit)(uc, "txtAmount").Text, Find(Of CalcEdit)(uc, "calcIntRate").Value, Find(Of RichTextBox)(uc, "rtbRemarks").Text)
                                        End Sub)
         Assert.Empty(onOpen)
         Assert.Empty(afterEmptySave)
@@ -152,6 +169,11 @@ Public Class CashAndBondScreensTests
         Assert.Equal(1000000D, CDec(saved("UnitFaceValue")))
         Assert.Equal(3000D, CDec(saved("Interest")))
         Assert.Equal(0.0365D, CDec(saved("TranYTM")))
+        Dim bizDay As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Assert.Contains(CStr(saved("qEventTrxID")), listedIds)
+        Assert.All(listedFunds, Sub(f) Assert.Equal("FUND01", f))
+        Assert.All(listedDates, Sub(d) Assert.Equal(bizDay.AddDays(-30).ToString("yyyy-MM-dd"), d))
+        Assert.Equal(CStr(saved("qEventTrxID")) & " 1000000 3.65 " & remark, reloaded)
     End Sub
 
     ' The sheet TOMSUpload of an .xls file with its cells changed: {column letter, row number, value}.

@@ -30,7 +30,7 @@ Public Class RepoAndBondTranScreensTests
                                                  End Sub)
         Assert.Equal(985000D, CDec(cost))
         Assert.Equal(-984980D, CDec(net))
-        Assert.Equal(New Date(2026, 1, 2), maturity)
+        Assert.Equal(New Date(2030, 6, 15), maturity)
         ' The save was confirmed and done; the form is reset for the next entry.
         Assert.Equal({"Would you like to continue save?", "Done"}, Messages.ToArray())
         Assert.Equal("", fundAfter)

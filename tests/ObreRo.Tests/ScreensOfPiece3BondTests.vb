@@ -54,16 +54,34 @@ Public Class ScreensOfPiece3BondTests
                                               End Sub)
     End Sub
 
+    ' BOND > Bond WholeSale Transaction: a buy of MGS2030 takes a fund of the user's list into its
+    ' grid (the fund's agent, AGT01, checked for bonds) with the fund's limit, and says nothing.
     <Fact>
     Public Sub BondWholeSaleTransactionFromBondPageAlsoOffersEdit()
         SignIn()
         Dim UC As New UcRBBondTransactionRetailnWS
         UC.Flag = True
+        Dim fundShown As String = Nothing, limit As Object = Nothing, messagesSeen As String() = Nothing
         OpenTabCheckingLoad(UC, "Bond Transaction WholeSale Screen", Sub()
                                                          Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                          Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
                                                          Assert.False(Find(Of DateEdit)(UC, "dtpAccDate").Enabled)
+                                                         mode.SelectedIndex = 1
+                                                         mode.SelectedIndex = 0
+                                                         Dim stock As LookUpEdit = Find(Of LookUpEdit)(UC, "cmbBndStock")
+                                                         stock.EditValue = "MGS2030"
+                                                         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(stock, {EventArgs.Empty})
+                                                         Messages.Clear()
+                                                         Dim view = ViewOf(UC, "gcBondPurchase")
+                                                         view.FocusedRowHandle = 0
+                                                         view.SetRowCellValue(0, "qFundCode", "FUND01")
+                                                         fundShown = view.GetRowCellDisplayText(0, "qFundCode")
+                                                         limit = view.GetRowCellValue(0, "MaxLimit")
+                                                         messagesSeen = Messages.ToArray()
                                                      End Sub)
+        Assert.Empty(messagesSeen)
+        Assert.Equal("FUND01", fundShown)
+        Assert.Equal(5000000D, CDec(limit))
     End Sub
 
     ' ---- Front office batch upload ----

@@ -4,14 +4,17 @@ Imports ObreRo
 Public Class StoppedJobsHTests
 
     ' PRIVATE BANKING > Bond Transaction, Order: the list holds the orders kept at OA or OK (a buy
-    ' order shows as Buy); closed with none picked it loads nothing; picking one loads it, and Update saves
-    ' it over the stored order.
+    ' order shows as Buy); closed with none picked it loads nothing; picking one loads it with its fund
+    ' (the user's fund list), the bond's coupon (3.9%), the interest accrued on its 1,000,000 from the
+    ' last coupon (15 Jun 2026, actual/actual, annual) to its value date (16 Dec 2026: 184 of 365 days)
+    ' and the yield of its price, and Update saves it over the stored order.
     <Fact>
     Public Sub BondTransactionLoadsAnOrderPickedAndUpdatesIt()
         SignIn()
         Dim uc As New UcRBBondTransaction
         uc.set_Flag(True)
         Dim listed As List(Of String) = Nothing, modes As List(Of String) = Nothing, loaded As Integer = -1, caption As String = "", cancelled As String = ""
+        Dim fundShown As String = Nothing, coupon As Decimal = -1, accrued As Decimal = -1, yieldShown As Decimal = -1
         OpenTab(uc, "Bond Transaction Screen", Sub()
                                                    ' The screen opens on Buy with the sell grid its designer set; choosing Sell, then Buy shows the buy grid.
                                                    Dim mode As DevExpress.XtraEditors.ComboBoxEdit = Find(Of DevExpress.XtraEditors.ComboBoxEdit)(uc, "CmbBndTranMode")
@@ -35,6 +38,10 @@ Public Class StoppedJobsHTests
                                                    Dim shown As DataTable = TryCast(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcBondPurchase").DataSource, DataTable)
                                                    If shown IsNot Nothing Then loaded = shown.Rows.Count
                                                    caption = Find(Of Control)(uc, "btnBondSave").Text
+                                                   fundShown = ViewOf(uc, "gcBondPurchase").GetRowCellDisplayText(0, "qFundCode")
+                                                   coupon = Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "CalcCoupon").Value
+                                                   accrued = Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcAccInt").Value
+                                                   yieldShown = Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "CalcBuyYield").Value
                                                    Find(Of DevExpress.XtraEditors.MemoEdit)(uc, "MmEditRemark").Text = "Done at the client's price"
                                                    Press(uc, "btnBondSave")
                                                End Sub)
@@ -44,6 +51,10 @@ Public Class StoppedJobsHTests
         Assert.All(modes, Sub(m) Assert.Contains(m, {"Buy", "Sell"}))
         Assert.True(loaded = 1, String.Join(" | ", Messages))
         Assert.Equal("U&pdate", caption)
+        Assert.Equal("FUND01", fundShown)
+        Assert.Equal(0.039D, coupon)
+        Assert.Equal(19660.27D, accrued)
+        Assert.InRange(yieldShown, 0.035D, 0.0351D)
         Assert.True(Messages.Contains("Updated Done"), String.Join(" | ", Messages))
         Dim stored As DataRow() = AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = 'J39FBNDORD01'")
         Assert.Equal(1, stored.Length)

@@ -18,7 +18,7 @@ Namespace RS_SDFCP
         <OperationContract()>
         Function ChangeAgentProcessByFund(ByVal dtFund As Global.FendarenServiceRef.RS_SDFTran.dsSDFTran.spGetFundListByPrincipalNTypeDataTable, ByVal AgentTo As String, ByVal EffectiveDate As Date, ByVal TransferAsset As Boolean) As Boolean
         <OperationContract()>
-        Function CheckComplianceAgentProduct(ByVal AgentCode As Integer, ByVal arg1 As String) As Boolean
+        Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal arg1 As String) As Boolean
         <OperationContract()>
         Sub CreateAgentPair(ByVal EffectiveDate As Date, ByVal AgentCommCat As String)
         <OperationContract()>

@@ -36,7 +36,7 @@ Namespace RS_SDFCP
             Return Channel.ChangeAgentProcessByFund(dtFund, AgentTo, EffectiveDate, TransferAsset)
         End Function
 
-        Public Function CheckComplianceAgentProduct(ByVal AgentCode As Integer, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
+        Public Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
             Return Channel.CheckComplianceAgentProduct(AgentCode, arg1)
         End Function
 

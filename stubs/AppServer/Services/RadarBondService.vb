@@ -86,8 +86,14 @@ Namespace Services
             ' is outside and brings none here, and the stored bond orders are the dealers' own.
         End Sub
 
+        ''' <summary>The interest accrued on 100 of face from the last coupon date to the value date: the
+        ''' period's coupon (100 x coupon, a fraction, / frequency) times the days run over the days of
+        ''' the period, counted on the Excel day-count basis (0 US 30/360, 1 actual/actual, 2 actual/360,
+        ''' 3 actual/365, 4 European 30/360).</summary>
         Public Function GetBndAccrInterest(ByVal ValueDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal Coupon As Decimal, ByVal Frequency As Integer, ByVal ExcelBasis As Integer, ByVal omitted As Integer, ByVal omitted2 As Integer, ByVal MaturityDate As Date, ByVal Jan As Date, ByVal IssueDate As Date) As Double Implements IRadarBondService.GetBndAccrInterest
-            Return 0
+            Dim period As Double = PeriodDays(LCD, NCD, Frequency, ExcelBasis)
+            If Frequency <= 0 OrElse ValueDate <= LCD OrElse period <= 0 Then Return 0
+            Return 100 * Coupon / Frequency * DayCount(LCD, ValueDate, ExcelBasis) / period
         End Function
 
         Public Function GetBNDCounponTrn(ByVal StockCode As String, ByVal ChangeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarBondService.GetBNDCounponTrn
@@ -106,8 +112,83 @@ Namespace Services
             Return 0
         End Function
 
+        ''' <summary>The yield (a fraction) of a bond bought at the price (per 100 of face) on the value
+        ''' date and redeemed at 100, as Excel's YIELD works it: in its last coupon period directly, else
+        ''' the rate at which its coupons and redemption, discounted, come to the price.</summary>
         Public Function GetBondYield(ByVal ValueDate As Date, ByVal MaturityDt As Date, ByVal Frequency As Integer, ByVal ExcelBasis As Integer, ByVal CalcCoupon As Decimal, ByVal PricetoClient As Decimal, ByVal arg6 As Boolean) As Double Implements IRadarBondService.GetBondYield
-            Return 0
+            If Frequency <= 0 OrElse Frequency > 12 OrElse ValueDate >= MaturityDt OrElse PricetoClient <= 0 Then Return 0
+            Dim coupons As Integer, run, period, toNext As Double
+            CouponPeriod(ValueDate, MaturityDt, Frequency, ExcelBasis, coupons, run, period, toNext)
+            Dim coupon As Double = 100 * CalcCoupon / Frequency
+            Dim dirty As Double = PricetoClient + run / period * coupon
+            If coupons <= 1 Then Return (100 + coupon - dirty) / dirty * Frequency * period / toNext
+            ' Newton's method on the price a trial yield gives.
+            Dim guess As Double = If(CalcCoupon > 0, CDbl(CalcCoupon), 0.05)
+            For i As Integer = 1 To 100
+                Dim slope As Double = (BondPrice(ValueDate, MaturityDt, CalcCoupon, guess + 0.000001, Frequency, ExcelBasis) - BondPrice(ValueDate, MaturityDt, CalcCoupon, guess - 0.000001, Frequency, ExcelBasis)) / 0.000002
+                If slope = 0 Then Exit For
+                Dim nextGuess As Double = guess - (BondPrice(ValueDate, MaturityDt, CalcCoupon, guess, Frequency, ExcelBasis) - PricetoClient) / slope
+                If Math.Abs(nextGuess - guess) < 0.0000000001 Then Return nextGuess
+                guess = nextGuess
+            Next
+            Return guess
+        End Function
+
+        ''' <summary>The clean price on 100 of face at the yield, as Excel's PRICE works it.</summary>
+        Private Shared Function BondPrice(ByVal settle As Date, ByVal maturity As Date, ByVal rate As Double, ByVal yld As Double, ByVal frequency As Integer, ByVal basis As Integer) As Double
+            Dim coupons As Integer, run, period, toNext As Double
+            CouponPeriod(settle, maturity, frequency, basis, coupons, run, period, toNext)
+            Dim coupon As Double = 100 * rate / frequency
+            If coupons <= 1 Then Return (100 + coupon) / (1 + toNext / period * yld / frequency) - run / period * coupon
+            Dim price As Double = 100 / Math.Pow(1 + yld / frequency, coupons - 1 + toNext / period)
+            For k As Integer = 1 To coupons
+                price += coupon / Math.Pow(1 + yld / frequency, k - 1 + toNext / period)
+            Next
+            Return price - run / period * coupon
+        End Function
+
+        ''' <summary>Counting back from maturity: the coupons left, the days from the previous coupon to
+        ''' settlement, the days of that coupon period and the days from settlement to the next coupon.</summary>
+        Private Shared Sub CouponPeriod(ByVal settle As Date, ByVal maturity As Date, ByVal frequency As Integer, ByVal basis As Integer, ByRef coupons As Integer, ByRef run As Double, ByRef period As Double, ByRef toNext As Double)
+            Dim nextCoupon As Date = maturity, lastCoupon As Date = maturity
+            coupons = 0
+            Do
+                coupons += 1
+                nextCoupon = lastCoupon
+                lastCoupon = maturity.AddMonths(-coupons * (12 \ frequency))
+                ' (a bond maturing on a month's last day pays on the last day of each coupon month)
+                If maturity.Day = Date.DaysInMonth(maturity.Year, maturity.Month) Then lastCoupon = New Date(lastCoupon.Year, lastCoupon.Month, Date.DaysInMonth(lastCoupon.Year, lastCoupon.Month))
+            Loop While lastCoupon > settle
+            run = DayCount(lastCoupon, settle, basis)
+            period = PeriodDays(lastCoupon, nextCoupon, frequency, basis)
+            toNext = If(basis = 0 OrElse basis = 4, period - run, (nextCoupon - settle).TotalDays)
+        End Sub
+
+        ''' <summary>The days of a coupon period: actual on basis 1, else a 365- or 360-day year's share.</summary>
+        Private Shared Function PeriodDays(ByVal lastCoupon As Date, ByVal nextCoupon As Date, ByVal frequency As Integer, ByVal basis As Integer) As Double
+            If frequency <= 0 Then Return 0
+            Select Case basis
+                Case 1 : Return (nextCoupon - lastCoupon).TotalDays
+                Case 3 : Return 365.0 / frequency
+                Case Else : Return 360.0 / frequency
+            End Select
+        End Function
+
+        ''' <summary>The days between two dates: 30/360 (US on basis 0, European on 4), else actual.</summary>
+        Private Shared Function DayCount(ByVal fromDate As Date, ByVal toDate As Date, ByVal basis As Integer) As Double
+            If basis <> 0 AndAlso basis <> 4 Then Return (toDate - fromDate).TotalDays
+            Dim day1 As Integer = fromDate.Day, day2 As Integer = toDate.Day
+            If basis = 0 Then
+                Dim lastFeb1 As Boolean = fromDate.Month = 2 AndAlso day1 = Date.DaysInMonth(fromDate.Year, 2)
+                If lastFeb1 AndAlso toDate.Month = 2 AndAlso day2 = Date.DaysInMonth(toDate.Year, 2) Then day2 = 30
+                If lastFeb1 Then day1 = 30
+                If day2 = 31 AndAlso day1 >= 30 Then day2 = 30
+                If day1 = 31 Then day1 = 30
+            Else
+                If day1 = 31 Then day1 = 30
+                If day2 = 31 Then day2 = 30
+            End If
+            Return (toDate.Year - fromDate.Year) * 360 + (toDate.Month - fromDate.Month) * 30 + (day2 - day1)
         End Function
 
         Public Function GetFoBndPositionTrnTranApproval(ByVal CAClass As String, ByVal DtBizDate As Date) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndPositionTrnTranApproval

@@ -190,7 +190,20 @@ Namespace Services
         End Function
 
         Public Function GetCashTrnListingByFundAndDate(ByVal szFundCode As String, ByVal Trad As Date) As DataTable Implements IRadarCashService.GetCashTrnListingByFundAndDate
-            Return Filtered(Table("FoCshPositionTrn").Clone())
+            ' The cash deals entered (the cash events Cash Deal Entry's saves keep) of the fund (a
+            ' pattern, "%%" for every fund) traded on the date asked, with the columns the listing and
+            ' its edit read, typed (no custodian fee is kept with a deal: 0).
+            Dim result As New DataTable("BoCshEventTrn")
+            For Each name As String In {"qEventTrxID", "qTrnCode", "qFundCode", "qStockCode", "qCPCode", "SettCurrency", "qBankAccNo", "CustodianCode", "Remarks", "ParcelID"}
+                result.Columns.Add(name, GetType(String))
+            Next
+            result.Columns.Add("TradeDate", GetType(Date))
+            result.Columns.Add("MaturityDate", GetType(Date))
+            result.Columns.Add("UnitFaceValue", GetType(Double))
+            result.Columns.Add("TranYTM", GetType(Double))
+            result.Columns.Add("CshTrnAccruedValuation", GetType(Integer))
+            result.Columns.Add("CustodianFeeFC", GetType(Double)).DefaultValue = 0.0
+            Return FilteredBetween(result, "TradeDate", Trad, Trad, "qFundCode", szFundCode)
         End Function
 
         Public Function GetCashTrnListingByFundGrpTradeDate(ByVal StrFundGrp As String, ByVal Trade As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarCashService.GetCashTrnListingByFundGrpTradeDate

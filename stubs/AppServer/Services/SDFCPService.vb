@@ -62,7 +62,7 @@ Namespace Services
             Return True
         End Function
 
-        Public Function CheckComplianceAgentProduct(ByVal AgentCode As Integer, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
+        Public Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
             Return True
         End Function
 

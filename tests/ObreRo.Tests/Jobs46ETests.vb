@@ -1,0 +1,32 @@
+Imports ObreRo
+
+''' <summary>Jobs of issue 46 that stopped on good input, through their screens.</summary>
+Public Class Jobs46ETests
+
+    ' PRIVATE BANKING > Linked Note Deal Entry, List: the order LNKORD01 picked loads with the stock
+    ' code of its counterparty's short code (CUST01: C01), and Save deals it under that code.
+    <Fact>
+    Public Sub LinkedNoteOrderPickedFromTheListIsDealt()
+        SignIn()
+        Dim uc As New UCRDLNKDealEntry
+        Dim stockCode As String = Nothing
+        OpenTab(uc, "Linked Note Deal Entry", Sub()
+                                                  WhenShown(Of FormLNKFoTrnListing)(Sub(f)
+                                                                                        Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtpTradeDate").DateTime = New Date(2026, 1, 2)
+                                                                                        Find(Of DevExpress.XtraEditors.LookUpEdit)(f, "cmbFundCode").EditValue = "%%"
+                                                                                        Dim view = ViewOf(f, "gcDCIFoTrnList")
+                                                                                        view.FocusedRowHandle = ShownIn(view, "qLnkOrderID").IndexOf("LNKORD01")
+                                                                                        Press(f, "btnEdit")
+                                                                                    End Sub)
+                                                  Press(uc, "btnList")
+                                                  stockCode = Find(Of Control)(uc, "txtStockCode").Text
+                                                  Press(uc, "btnSave")
+                                              End Sub)
+        Assert.Equal("DLN*MYR*C01", stockCode)
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_RecordSaved, Messages)
+        Dim dealt As DataRow = Assert.Single(AppServer.Store.Table("FoLnkPositionTrn").Select("qLnkOrderID = 'LNKORD01'"))
+        Assert.Equal("DLN*MYR*C01", CStr(dealt("qStockCode")))
+        Assert.Equal("F", CStr(dealt("Uploaded")))
+    End Sub
+
+End Class
