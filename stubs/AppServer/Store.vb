@@ -312,13 +312,11 @@ Public Module Store
         Dim joinWord As String = "\s(?:inner\s+|left\s+(?:outer\s+)?)?join\s"
         Dim parts As String() = Regex.Split(name, joinWord, RegexOptions.IgnoreCase)
         Dim kinds As MatchCollection = Regex.Matches(name, joinWord, RegexOptions.IgnoreCase)
-        ' The table function listing a company's funds reads the fund table (the sample funds carry no company).
-        If Regex.IsMatch(name, "^(dbo\.)?fn_GetFundListByCompany\('[^']*'\)$", RegexOptions.IgnoreCase) Then Return Table("aaAAAFundSdf")
-        ' A derived table joining selects with UNION is run in the SQL engine: the reading below takes its
-        ' first select alone.
-        If Regex.IsMatch(name, "^\(\s*select\s.*\sunion\s.*\)\s*(?:as\s+)?\w+$", RegexOptions.IgnoreCase Or RegexOptions.Singleline) Then
-            Dim ran As DataSet = SqlEngine.Run("SELECT * FROM " & name)
-            Return If(ran.Tables.Count > 0, ran.Tables(0), New DataTable())
+        ' A table function (the company's or the user's fund list), which the SQL engine maps, and a derived
+        ' table joining selects with UNION (the reading below takes its first select alone) are run in the SQL engine.
+        If Regex.IsMatch(name, "^(dbo\.)?\w+\('(?:[^']|'')*'\)$") OrElse Regex.IsMatch(name, "^\(\s*select\s.*\sunion\s.*\)\s*(?:as\s+)?\w+$", RegexOptions.IgnoreCase Or RegexOptions.Singleline) Then
+            Dim rows As DataSet = SqlEngine.Run("SELECT * FROM " & name)
+            Return If(rows.Tables.Count > 0, rows.Tables(0), New DataTable())
         End If
         ' A derived table, (SELECT [DISTINCT] columns FROM tables [WHERE condition]) AS name, reads its
         ' tables (joined; word aliases read as letters), keeps the rows the condition holds for (ignored
