@@ -397,7 +397,7 @@ Public Class ScreensOfPiece4Tests
                                                        Assert.Equal(New String() {"Bank Account Number Changes Saved."}, Messages.ToArray())
                                                        Assert.Equal("", Find(Of TextEdit)(screen, "txtCounterParty").Text)
                                                    End Sub)
-        Dim saved As DataRow = AppServer.Store.Table("aaAAABankAccountSdfSql").Select("qBankAccNo = 'BANKAC19'").Single()
+        Dim saved As DataRow = AppServer.Store.Table("aaAAABankAccountSdf").Select("qBankAccNo = 'BANKAC19'").Single()
         Assert.Equal("Trust Account Nine", CStr(saved("BankAccName")))
         Assert.Equal("110209", CStr(saved("BankGL")))
         Assert.Equal("FUND01", CStr(saved("PaymentEntity")))

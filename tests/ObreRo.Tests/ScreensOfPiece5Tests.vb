@@ -361,7 +361,8 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
                     Assert.Equal(1200.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0002"), "CalBal")))
 
-                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue("BANKAC09")
+                    ' the trust account of ledger 110209 (BANKAC09, unless the bank account test has renumbered it)
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue(AppServer.Store.Table("aaAAABankAccountSdf").Select("BankGL = '110209'")(0)("qBankAccNo"))
                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpStartDate").DateTime = New Date(2026, 1, 1)
                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpEndDate").DateTime = New Date(2026, 1, 31)
                     Press(UC, "btnView")

@@ -62,7 +62,8 @@ Namespace Services
         End Function
 
         Public Function GetDataByBankAcc(ByVal BankAccNo As String) As dsSDFAccounting.aaAAABankAccountSdfSqlDataTable Implements ISDFAccoutingService.GetDataByBankAcc
-            Return Filtered(New dsSDFAccounting.aaAAABankAccountSdfSqlDataTable, "qBankAccNo", BankAccNo)
+            ' The typed table aaAAABankAccountSdfSql holds the rows of the bank account table itself.
+            Return FilteredFrom("aaAAABankAccountSdf", New dsSDFAccounting.aaAAABankAccountSdfSqlDataTable, "qBankAccNo", BankAccNo)
         End Function
 
         Public Function GetDataByPrefix(ByVal Prefix As String) As dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable Implements ISDFAccoutingService.GetDataByPrefix
@@ -125,6 +126,9 @@ Namespace Services
         End Function
 
         Public Sub UpdateBankAcc(ByVal Dt As dsSDFAccounting.aaAAABankAccountSdfSqlDataTable) Implements ISDFAccoutingService.UpdateBankAcc
+            ' The rows go into the bank account table, which the account look-ups read and from which the
+            ' number change deletes the old account.
+            Dt.TableName = "aaAAABankAccountSdf"
             Save(Dt)
         End Sub
 
