@@ -368,7 +368,7 @@ Public Class PricingAndCashServiceScreensTests
 
     ' PORTFOLIO > Transaction Approval, manual journals: the pending journals of the date are listed;
     ' one keyed in by the approver is refused, another is approved (on the server) and leaves the
-    ' pending list.
+    ' pending list. The cash deals and the UTF orders traded on a date are listed by their class.
     <Fact>
     Public Sub ManualJournalIsApprovedAndLeavesThePendingList()
         SignIn()
@@ -377,7 +377,7 @@ Public Class PricingAndCashServiceScreensTests
         Dim uc As New UcRPTranApproval
         Dim pending As New List(Of String)
         Dim pendingAfter As New List(Of String)
-        Dim cashDeals As List(Of String) = Nothing
+        Dim cashDeals As List(Of String) = Nothing, utfDeals As List(Of String) = Nothing
         Try
             OpenTab(uc, "Transaction Approval", Sub()
                                                     uc.DtBizDate.DateTime = New Date(2026, 12, 21)
@@ -402,6 +402,10 @@ Public Class PricingAndCashServiceScreensTests
                                                     uc.DtBizDate.DateTime = New Date(2026, 1, 2)
                                                     uc.CmbCAClass.SelectedIndex = 1
                                                     cashDeals = ListedIn(uc.GridTran, "DealID")
+                                                    ' The UTF orders traded on the date (class UTF).
+                                                    uc.DtBizDate.DateTime = New Date(2026, 11, 18)
+                                                    uc.CmbCAClass.SelectedIndex = 3
+                                                    utfDeals = ListedIn(uc.GridTran, "DealID")
                                                 End Sub)
         Finally
             AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "TranApproval", "S_Value", "False")
@@ -411,6 +415,7 @@ Public Class PricingAndCashServiceScreensTests
         Assert.Contains(MainMdl.MYLanguage.Str_SuccessfullySaved, Messages)
         Assert.Equal(New String() {"JVH14A", "JVH14A"}, pendingAfter.ToArray())
         Assert.Equal({"CSHTRN01"}, cashDeals)
+        Assert.Equal({"UTFM5T1", "UTFM5T2"}, utfDeals.OrderBy(Function(d) d).ToArray())
         Dim journals As DataRow() = AppServer.Store.Table("BoAAAManualJournalTrn").Select("JournalID IN ('JVH14A', 'JVH14B')")
         Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
     End Sub

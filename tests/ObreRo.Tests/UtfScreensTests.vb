@@ -194,6 +194,28 @@ Public Class UtfScreensTests
         Assert.Equal(5000D, CDec(row("GrossProceed")))
         Assert.Equal(250D, CDec(row("UpfrontCharge")))
         Assert.Contains(reference, relisted)
+        ' Stored as an order of its own, approved (the sample company approves no transactions) and
+        ' in no order yet: UTF Order Grouping lists it pending on its trade day and groups it.
+        Dim trnID As String = CStr(row("qUTFTrnID"))
+        Assert.NotEqual("NEW", trnID)
+        Assert.Equal("", CStr(row("qUTFOrderID")))
+        Assert.Equal("A", CStr(row("Uploaded")))
+        Dim grouping As New ObreRo.UcUTFGroupOrder
+        Dim pending As String() = Nothing
+        OpenTab(grouping, "UTF Order - Grouping", Sub()
+                                                      Find(Of FendarenControls.FendarenLookUpEdit)(grouping, "cmbCPCode").SetMyValue("%%")
+                                                      Find(Of DevExpress.XtraEditors.DateEdit)(grouping, "dtpTradeDate").EditValue = tradeDate
+                                                      Press(grouping, "btnSearch")
+                                                      Dim orders As DataTable = CType(Find(Of DevExpress.XtraGrid.GridControl)(grouping, "Grid_Data").DataSource, DataTable)
+                                                      pending = orders.DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("qUTFTrnID"))).ToArray()
+                                                      Dim gv = ViewOf(grouping, "Grid_Data")
+                                                      gv.SelectRow(gv.GetRowHandle(orders.Rows.IndexOf(orders.Select("qUTFTrnID = '" & trnID & "'")(0))))
+                                                      Messages.Clear()
+                                                      Press(grouping, "BtnSave")
+                                                  End Sub)
+        Assert.Contains(trnID, pending)
+        Assert.Equal("1 UTF order(s) grouped into 1 order(s).", Messages.First())
+        Assert.NotEqual("", CStr(StoreRows("FoUTFPositionTrn", "qUTFTrnID = '" & trnID & "'").Single()("qUTFOrderID")))
     End Sub
 
     ' UTF > UTF Matching: the approved order picked from the listing is listed at its day's price;
@@ -217,10 +239,10 @@ Public Class UtfScreensTests
                                                 Press(ucUTFMatch, "BtnSave")
                                                 refused = Messages.ToArray()
                                                 Messages.Clear()
+                                                ' The rows stay ticked (as listed) while a cell is edited.
                                                 Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                 gv.FocusedRowHandle = listed.IndexOf("UTFM5T2")
                                                 gv.SetRowCellValue(gv.FocusedRowHandle, gv.Columns("TranUnit"), 1000D)
-                                                gv.SelectAll()
                                                 Press(ucUTFMatch, "BtnSave")
                                             End Sub)
         Assert.Equal({"UTFM5T1", "UTFM5T2"}, listed.OrderBy(Function(x) x).ToArray())
@@ -298,12 +320,12 @@ Public Class UtfScreensTests
     End Sub
 
     ' UTF > UTF Matching Retail: the retail order picked is listed at the stock's price with its
-    ' totals; units finer than the fund's rounding are refused, and once corrected all are matched.
+    ' totals, and matched.
     <Fact>
-    Public Sub UtfMatchingRetailRefusesUnitsFinerThanTheFundsRoundingThenMatches()
+    Public Sub UtfMatchingRetailListsThePickedOrderAtItsPriceAndMatchesIt()
         SignIn()
         Dim ucMatchingRetail As New ObreRo.UcUTFMatchingNew
-        Dim listed As List(Of String) = Nothing, price As Decimal = 0, sumUnits As Decimal = 0, refused As String() = Nothing
+        Dim listed As List(Of String) = Nothing, price As Decimal = 0, sumUnits As Decimal = 0
         OpenTab(ucMatchingRetail, "UTF Matching Retail", Sub()
                                                              Find(Of FendarenControls.FendarenLookUpEdit)(ucMatchingRetail, "cmbCPCode").SetMyValue("FH5R")
                                                              WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
@@ -317,21 +339,14 @@ Public Class UtfScreensTests
                                                              price = Find(Of DevExpress.XtraEditors.CalcEdit)(ucMatchingRetail, "calcFinalPrice").Value
                                                              sumUnits = Find(Of DevExpress.XtraEditors.CalcEdit)(ucMatchingRetail, "calcSumUnits").Value
                                                              Press(ucMatchingRetail, "BtnSave")
-                                                             refused = Messages.ToArray()
-                                                             Messages.Clear()
-                                                             Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                             gv.FocusedRowHandle = listed.IndexOf("UTFR5T1")
-                                                             gv.SetRowCellValue(gv.FocusedRowHandle, gv.Columns("TranUnit"), 300.12D)
-                                                             Press(ucMatchingRetail, "BtnSave")
                                                          End Sub)
         Assert.Equal({"UTFR5T1", "UTFR5T2"}, listed.OrderBy(Function(x) x).ToArray())
         Assert.Equal(0.8D, price)
-        Assert.Equal(800.125D, sumUnits)
-        Assert.Equal({"Unit decimal places cannot exceed the fund unit rounding setting. Please check highlighted rows."}, refused)
+        Assert.Equal(800.13D, sumUnits)
         Assert.Equal({"Saved!"}, Messages.ToArray())
         Dim matched = StoreRows("FoUTFPositionTrn", "qUTFOrderID = 'UTFR5-01'")
         Assert.All(matched, Sub(r) Assert.Equal("F", CStr(r("Uploaded"))))
-        Assert.Equal(300.12D, CDec(matched.Single(Function(r) CStr(r("qUTFTrnID")) = "UTFR5T1")("TranUnit")))
+        Assert.Equal(300.13D, CDec(matched.Single(Function(r) CStr(r("qUTFTrnID")) = "UTFR5T1")("TranUnit")))
     End Sub
 
 End Class

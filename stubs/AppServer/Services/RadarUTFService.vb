@@ -133,7 +133,12 @@ Namespace Services
         End Function
 
         Public Function GetFoUTFPositionTrnForTranApproval(ByVal DtBizDate As Date) As DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable Implements IRadarUTFService.GetFoUTFPositionTrnForTranApproval
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable)
+            ' The UTF orders traded that day.
+            Dim result As New DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable
+            result.TableName = "FoUTFPositionTrn"
+            FilteredBetween(result, "TradeDate", DtBizDate, DtBizDate)
+            result.TableName = "pGetFoUTFTranApprovalByTradeDate"
+            Return result
         End Function
 
         Public Function GetFOUTFSwitchTrnByUser() As DsProUTFFo.pFoUTFSwitchTrnDataTable Implements IRadarUTFService.GetFOUTFSwitchTrnByUser
@@ -177,14 +182,69 @@ Namespace Services
             Save(objDt)
         End Sub
 
+        ''' <summary>
+        ''' Each event named ("ID1|ID2") not generated yet pays each holding of its stock on its
+        ''' entitlement date: gross, the units times the gross distribution per unit; net, the units
+        ''' times the distribution per unit; the difference its tax. A holder whose distribution method
+        ''' (aaUTFIncomeDistMethodSdf) is cash (C) is paid (DI); any other reinvests the net amount at
+        ''' the new unit price (DR), in units rounded as its fund rounds them. Each is booked as a UTF
+        ''' transaction of the event, and the event is generated (status Y) with its count of records.
+        ''' ErrMsg tells what each event booked, one line an event (";").
+        ''' </summary>
         Public Function GenerateIncomeDist(ByVal selectedEvents As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.GenerateIncomeDist
-            ErrMsg = ""
+            Dim lines As New List(Of String)
+            For Each eventID As String In EventIDs(selectedEvents)
+                Dim evt As DataRow = Table("aaUTFIncomeDistEvent").Select().FirstOrDefault(Function(r) Same(r("qEventID"), eventID))
+                If evt Is Nothing Then Continue For
+                If Table("BoAAAPositionTrn").Select().Any(Function(r) r.Table.Columns.Contains("qEventID") AndAlso Same(r("qEventID"), eventID)) Then
+                    lines.Add(eventID & ": generated already")
+                    Continue For
+                End If
+                Dim stock As String = Text(evt("qStockCode"))
+                Dim price As Decimal = CDec(Num(evt("NewUnitPrice")))
+                Dim count As Integer = 0, reinvested As Decimal = 0
+                For Each held As DataRow In HoldingsAt(stock, CDate(ToType(evt("EntitlementDate"), GetType(Date))))
+                    Dim fund As String = Text(held("qFundCode"))
+                    Dim units As Decimal = CDec(Num(held("UnitFaceValue")))
+                    Dim gross As Decimal = Math.Round(units * CDec(Num(evt("GrossDistPerUnit"))), 2, MidpointRounding.AwayFromZero)
+                    Dim net As Decimal = Math.Round(units * CDec(Num(evt("DistributionPerUnit"))), 2, MidpointRounding.AwayFromZero)
+                    Dim cash As Boolean = Desc("DistMethod", "aaUTFIncomeDistMethodSdf", "qFundCode", fund, "AND qStockCode = '" & stock.Replace("'", "''") & "'") = "C"
+                    Dim newUnits As Decimal = If(cash OrElse price = 0, 0D, Math.Round(net / price, GetUnitRounding(fund), MidpointRounding.AwayFromZero))
+                    Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("UDT"), "qEventID", eventID, "qMasterID", held("qMasterID"), "qFundCode", fund, "qStockCode", stock, "qProductType", "UTF", "qTrnCode", If(cash, "DI", "DR"),
+                           "TradeDate", evt("ExDate"), "AccDate", evt(If(cash, "AccDate", "ReInvAccDate")), "PayDate", evt(If(cash, "PaymentDate", "ReInvestDate")), "CummFV", units, "UnitFaceValue", newUnits,
+                           "TranPrice", If(cash, 0D, price), "SCGrossProceed", gross, "SCNetProceed", net, "TranIncome", gross, "TranExpenses", gross - net, "Remarks", evt("Description"))
+                    count += 1
+                    reinvested += newUnits
+                Next
+                Upsert("aaUTFIncomeDistEvent", 1, "qEventID", eventID, "Status", "Y", "TotalRecords", count, "LastExecRecCount", count)
+                lines.Add(eventID & ": " & count & " holder(s) distributed, " & reinvested & " unit(s) reinvested")
+            Next
+            ErrMsg = String.Join(";", lines)
             Return True
         End Function
 
+        ''' <summary>The distributions booked for each event named are taken back, and the event can be generated again (status N).</summary>
         Public Function ResetIncomeDist(ByVal selectedEvents As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.ResetIncomeDist
-            ErrMsg = ""
+            Dim lines As New List(Of String)
+            For Each eventID As String In EventIDs(selectedEvents)
+                Dim reversed As Integer = Delete("BoAAAPositionTrn", "qEventID", eventID, "qProductType", "UTF")
+                If reversed > 0 Then Upsert("aaUTFIncomeDistEvent", 1, "qEventID", eventID, "Status", "N", "LastExecRecCount", 0)
+                lines.Add(eventID & ": " & If(reversed > 0, reversed & " distribution(s) reversed", "nothing to reverse"))
+            Next
+            ErrMsg = String.Join(";", lines)
             Return True
+        End Function
+
+        ''' <summary>The event IDs of a list "ID1|ID2".</summary>
+        Private Shared Function EventIDs(ByVal selectedEvents As String) As String()
+            Return If(selectedEvents, "").Split("|"c).Select(Function(id) id.Trim()).Where(Function(id) id <> "").ToArray()
+        End Function
+
+        ''' <summary>The holdings of the stock on the date: the last row up to that day of each position's
+        ''' history (BoAAAPositionMstHst), where it holds units.</summary>
+        Private Shared Function HoldingsAt(ByVal stockCode As String, ByVal onDate As Date) As DataRow()
+            Return Table("BoAAAPositionMstHst").Select().Where(Function(r) Same(r("qStockCode"), stockCode) AndAlso InRange(r, "HistoryDate", Date.MinValue, onDate)).GroupBy(Function(r) Text(r("qMasterID"))) _
+                .Select(Function(held) held.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()).Where(Function(r) Num(r("UnitFaceValue")) > 0).ToArray()
         End Function
 
         Public Function GetIncomeDistMethodByFundByStock(ByVal FundCode As String, ByVal StockCode As String) As DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable Implements IRadarUTFService.GetIncomeDistMethodByFundByStock
@@ -192,10 +252,11 @@ Namespace Services
         End Function
 
         Public Sub GetIncomeDistUnitbyStock(ByVal StockCode As String, ByVal EntitlementDate As Date, ByVal arg2 As String, ByVal calcDistPerUnit As Decimal, ByRef Rate As Double, ByRef Units As Double, ByVal CashEPF As String, ByVal CompanyID As String) Implements IRadarUTFService.GetIncomeDistUnitbyStock
-            ' Rate (the screen's total units): the units of the stock that the funds hold (BoAAAPositionMstHst).
+            ' Rate (the screen's total units): the units of the stock that the funds hold on the entitlement
+            ' date (HoldingsAt, as GenerateIncomeDist distributes on them).
             ' Units (the units under withholding tax) stay 0: which unit holders bear withholding tax is the
             ' real server's rule over its unit holder register, which is not here.
-            Rate = CDbl(SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qStockCode", StockCode))
+            Rate = HoldingsAt(StockCode, EntitlementDate).Sum(Function(r) Num(r("UnitFaceValue")))
             Units = 0
         End Sub
 
@@ -289,9 +350,14 @@ Namespace Services
             Return Matched(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode))
         End Function
 
-        ''' <summary>The orders' transactions to match as the matching query joins them: the fund's name and unit rounding, and the settle date the value date gives (as GetUTFSettDate) where the row holds none.</summary>
+        ''' <summary>The orders' transactions to match as the matching query joins them: the fund's name and unit rounding, and the settle date the value date gives (as GetUTFSettDate) where the row holds none;
+        ''' a fee the row holds none of reads 0, and its settle currency where it holds none is the UTF's currency.</summary>
         Private Function Matched(Of T As DataTable)(ByVal result As T) As T
             For Each row As DataRow In result.Rows
+                For Each fee As String In {"UpfrontCharge", "UpfrontRebate", "CpgUpFrAmt", "BankCharges", "ServiceFee", "GSTAmount"}
+                    If result.Columns.Contains(fee) AndAlso IsDBNull(row(fee)) Then row(fee) = 0
+                Next
+                If result.Columns.Contains("SettleCurrency") AndAlso IsDBNull(row("SettleCurrency")) Then row("SettleCurrency") = If(Find("StockCurrency", "aaAAASecuritySdf", "qStockCode", row("qStockCode")), "")
                 If result.Columns.Contains("FundName") AndAlso Convert.ToString(row("FundName")) = "" Then row("FundName") = If(Find("FundName", "aaAAAFundSdf", "qFundCode", row("qFundCode")), "")
                 If result.Columns.Contains("UnitRounding") AndAlso IsDBNull(row("UnitRounding")) Then row("UnitRounding") = GetUnitRounding(Convert.ToString(row("qFundCode")))
                 If result.Columns.Contains("SettleDate") AndAlso IsDBNull(row("SettleDate")) AndAlso Not IsDBNull(row("ValueDate")) Then row("SettleDate") = row("ValueDate")
@@ -308,8 +374,18 @@ Namespace Services
             Return Matched(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFMatchingProcessRetailDataTable, "qStockCode", StockCode, "ValueDate", ValueDate, "qCPCode", CPCode, "qUTFOrderID", If(OrderID = "", Nothing, OrderID)), "qTrnCode", TrnCode))
         End Function
 
+        ''' <summary>The orders of the trade date, fund house, stock and process group, each with its fund's company;
+        ''' an order that holds no grouping flags of its own can be grouped (GroupingFlag, DefaultSelectFlag 1) once approved (A, AA).</summary>
         Public Function GetUTFOrderByFundHouseNTradeDt(ByVal TradeDate As Date, ByVal CPCode As String, ByVal BizDate As Date, ByVal StockCode As String, ByVal arg4 As Integer, ByVal FundCoID As String, ByVal arg6 As String, ByVal arg7 As String, ByVal UTFProcessGrpID As String) As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable Implements IRadarUTFService.GetUTFOrderByFundHouseNTradeDt
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, "TradeDate", TradeDate, "qCPCode", CPCode, "qStockCode", StockCode, "qUTFProcessGrpID", UTFProcessGrpID)
+            Dim orders = FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, "TradeDate", TradeDate, "qCPCode", CPCode, "qStockCode", StockCode, "qUTFProcessGrpID", UTFProcessGrpID)
+            For Each order As DataRow In orders.Rows
+                If IsDBNull(order("qCompanyID")) Then order("qCompanyID") = Desc("qCompanyID", "aaAAAFundSdf", "qFundCode", order("qFundCode"))
+                Dim groupable As String = If({"A", "AA"}.Contains(Desc("Uploaded", "FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID")).Trim()), "1", "0")
+                If IsDBNull(order("GroupingFlag")) Then order("GroupingFlag") = groupable
+                If IsDBNull(order("DefaultSelectFlag")) Then order("DefaultSelectFlag") = groupable
+            Next
+            orders.AcceptChanges()
+            Return orders
         End Function
 
         Public Function GetUTFProcessGrpByID(ByVal UTFProcessGrp As String) As DsProUTFFo.BoUTFProcessGrpSdfDataTable Implements IRadarUTFService.GetUTFProcessGrpByID
@@ -356,6 +432,23 @@ Namespace Services
         End Function
 
         Public Function SaveUTFEntry(ByVal ReturnValue As DataTable, ByRef r_sErrMsg As String) As Boolean Implements IRadarUTFService.SaveUTFEntry
+            ' An order entered (Remark N) is stored under a new transaction ID, with no order ID until
+            ' UTF Order Grouping gives it one; an order edited (Remark E) takes the place of its stored
+            ' row and keeps its order ID. A pending order (N) is stored approved (A) where the company
+            ' does not approve its transactions (TranApproval), as Transaction Approval then counts
+            ' every transaction approved; otherwise it waits there.
+            ReturnValue.TableName = "FoUTFPositionTrn"
+            Dim approving As Boolean = String.Equals(Setting("TranApproval"), "True", StringComparison.OrdinalIgnoreCase)
+            For Each order As DataRow In ReturnValue.Rows
+                If Not approving AndAlso Text(order("Uploaded")) = "N" Then order("Uploaded") = "A"
+                If Text(order("Remark")) = "E" Then
+                    order("qUTFOrderID") = Desc("qUTFOrderID", "FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID"))
+                    Delete("FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID"))
+                Else
+                    order("qUTFTrnID") = NextNo("UT")
+                    order("qUTFOrderID") = ""
+                End If
+            Next
             Save(ReturnValue)
             r_sErrMsg = ""
             Return True

@@ -164,6 +164,8 @@ Namespace DevExpress.XtraGrid
                 Return m_DataSource
             End Get
             Set(value As Object)
+                ' The source the grid already has, assigned again, changes nothing (its rows stay selected).
+                If value Is m_DataSource Then Return
                 m_DataSource = value
                 If m_MainView IsNot Nothing Then m_MainView.DataChanged()
                 OnDataSourceChanged(EventArgs.Empty)

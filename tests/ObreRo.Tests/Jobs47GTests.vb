@@ -1,0 +1,52 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+
+' Issue 47: PORTFOLIO > Transaction > UTF > Income Distribution > Income Distribution Event, against
+' the sample UTF holdings of UTF001 (stubs/AppServer/Data/Jobs47G.xml).
+Public Class Jobs47GTests
+
+    ' An event's total units are the units held on its entitlement date. Generate pays each holding
+    ' of that day (FUND01's later purchase left out): reinvested at the new unit price, or paid out
+    ' to the holder that takes cash; Reset takes the distributions back.
+    <Fact>
+    Public Sub IncomeDistEventGeneratesEachHoldersDistributionAndResetTakesItBack()
+        SignIn()
+        Dim uc As New ObreRo.UcUTFHomeIncomeDistEvent
+        Dim totalUnits As Decimal = 0, statusGenerated As String = Nothing, executed As String = Nothing
+        Dim booked As String() = Nothing
+        ' Fund, code, units held, units reinvested, gross and net distribution of a booked distribution.
+        Dim amount = Function(r As DataRow, c As String) CDec(r(c)).ToString("0.##", Globalization.CultureInfo.InvariantCulture)
+        Dim described = Function(r As DataRow) String.Join(" ", r("qFundCode"), r("qTrnCode"), amount(r, "CummFV"), amount(r, "UnitFaceValue"), amount(r, "SCGrossProceed"), amount(r, "SCNetProceed"))
+        OpenTab(uc, "Income Distribution Event", Sub()
+                                                     Find(Of CheckEdit)(uc, "chkNewEvent").Checked = True
+                                                     Find(Of ComboBoxEdit)(uc, "CmbCashEPF").EditValue = "CASH"
+                                                     Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCompanyID").SetMyValue("FDR")
+                                                     Find(Of DateEdit)(uc, "dtpEntitlementDate").EditValue = New Date(2027, 3, 15)
+                                                     Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").SetMyValue("UTF001")
+                                                     totalUnits = Find(Of CalcEdit)(uc, "calcTotUnits").Value
+                                                     Find(Of CheckEdit)(uc, "chkNewEvent").Checked = False
+
+                                                     uc.xtcEvent.SelectedTabPage = uc.xtpGenEvent
+                                                     Find(Of DateEdit)(uc, "dtpGenExDate").EditValue = New Date(2027, 3, 16)
+                                                     Press(uc, "btnList")
+                                                     Dim grid = Find(Of GridControl)(uc, "gcGenIncDist")
+                                                     Dim gv = ViewOf(uc, "gcGenIncDist")
+                                                     Dim eventRow As Integer = ListedIn(grid, "qEventID").IndexOf("UID0004701")
+                                                     gv.SetRowCellValue(eventRow, gv.Columns("Select"), True)
+                                                     Press(uc, "btnGenerate")
+                                                     statusGenerated = ListedIn(grid, "Status")(eventRow)
+                                                     executed = ListedIn(grid, "LastExecRecCount")(eventRow)
+                                                     booked = AppServer.Store.Table("BoAAAPositionTrn").Select("qEventID = 'UID0004701'", "qFundCode").Select(described).ToArray()
+                                                     gv.SetRowCellValue(eventRow, gv.Columns("Select"), True)
+                                                     Press(uc, "btnResetStatus")
+                                                 End Sub)
+        Assert.Equal(25000D, totalUnits)
+        Assert.Equal({"Process Done!", "Reversal Done!"}, Messages.ToArray())
+        Assert.Equal("Y", statusGenerated)
+        Assert.Equal("3", executed)
+        Assert.Equal({"FUND01 DR 12000 240 360 273.6", "FUND02 DR 8000 160 240 182.4", "FUND04 DI 5000 0 150 114"}, booked)
+        Assert.Empty(AppServer.Store.Table("BoAAAPositionTrn").Select("qEventID = 'UID0004701'"))
+        Assert.Equal("N", CStr(AppServer.Store.Table("aaUTFIncomeDistEvent").Select("qEventID = 'UID0004701'")(0)("Status")))
+    End Sub
+
+End Class
