@@ -369,14 +369,15 @@ Public Class PricingAndCashServiceScreensTests
     ' PORTFOLIO > Transaction Approval (the sample company approves its transactions, one tier), manual
     ' journals: the pending journals of the date are listed; one keyed in by the approver is refused,
     ' another is approved (on the server) and leaves the pending list. The bond and equity deals listed
-    ' are those traded on the date; a bond deal approved leaves the list.
+    ' are those traded on the date; a bond deal approved leaves the list. The cash deals and the UTF orders
+    ' traded on a date are listed by their class.
     <Fact>
     Public Sub ManualJournalIsApprovedAndLeavesThePendingList()
         SignIn()
         Dim uc As New UcRPTranApproval
         Dim pending As New List(Of String)
         Dim pendingAfter As New List(Of String)
-        Dim cashDeals As List(Of String) = Nothing
+        Dim cashDeals As List(Of String) = Nothing, utfDeals As List(Of String) = Nothing
         Dim januaryJournals As List(Of String) = Nothing, equityDeals As List(Of String) = Nothing
         Dim bondDeals As New List(Of String), bondDealsAfter As New List(Of String)
         Dim Shown = Function() Enumerable.Range(0, uc.GridViewTran.RowCount).Select(Function(i) CStr(uc.GridViewTran.GetRowCellValue(i, "DealID"))).ToList()
@@ -419,6 +420,10 @@ Public Class PricingAndCashServiceScreensTests
                                                 Answers.Enqueue(DialogResult.Yes)
                                                 uc.BtnApprove.PerformClick()
                                                 bondDealsAfter = Shown()
+                                                ' The UTF orders traded on 18 Nov 2026 (class UTF).
+                                                uc.DtBizDate.DateTime = New Date(2026, 11, 18)
+                                                uc.CmbCAClass.SelectedIndex = 3
+                                                utfDeals = ListedIn(uc.GridTran, "DealID")
                                             End Sub)
         Assert.Equal(New String() {"JVH14A", "JVH14A", "JVH14B", "JVH14B"}, pending.OrderBy(Function(j) j).ToArray())
         Assert.Contains("Dealer ID must be different with Approver ID", Messages)
@@ -434,6 +439,7 @@ Public Class PricingAndCashServiceScreensTests
         Assert.Equal(bondDeals.Where(Function(d) d <> "BNDC02"), bondDealsAfter)
         Dim approval As DataRow = AppServer.Store.Table("FoAAAApprovalTrn").Select("qEventTrxID = 'BNDC02'").Single()
         Assert.Equal("BND|admin", CStr(approval("ComplianceAssetClass")) & "|" & CStr(approval("ApprovedBy")))
+        Assert.Equal({"UTFM5T1", "UTFM5T2"}, utfDeals.OrderBy(Function(d) d).ToArray())
         Dim journals As DataRow() = AppServer.Store.Table("BoAAAManualJournalTrn").Select("JournalID IN ('JVH14A', 'JVH14B')")
         Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
     End Sub
