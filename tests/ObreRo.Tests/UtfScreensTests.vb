@@ -194,12 +194,24 @@ Public Class UtfScreensTests
         Assert.Equal(5000D, CDec(row("GrossProceed")))
         Assert.Equal(250D, CDec(row("UpfrontCharge")))
         Assert.Contains(reference, relisted)
-        ' Stored as an order of its own, approved (the sample company approves no transactions) and
-        ' in no order yet: UTF Order Grouping lists it pending on its trade day and groups it.
+        ' Stored as an order of its own, in no order yet and pending approval (the sample company approves
+        ' its transactions): Transaction Approval lists it on its trade day and approves it, then UTF Order
+        ' Grouping lists it pending and groups it.
         Dim trnID As String = CStr(row("qUTFTrnID"))
         Assert.NotEqual("NEW", trnID)
         Assert.Equal("", CStr(row("qUTFOrderID")))
-        Assert.Equal("A", CStr(row("Uploaded")))
+        Assert.Equal("N", CStr(row("Uploaded")))
+        Dim approval As New ObreRo.UcRPTranApproval
+        OpenTab(approval, "Transaction Approval", Sub()
+                                                      approval.DtBizDate.DateTime = CDate(tradeDate)
+                                                      approval.CmbCAClass.SelectedIndex = 3
+                                                      Dim listed As List(Of String) = ListedIn(approval.GridTran, "DealID")
+                                                      approval.GridViewTran.FocusedRowHandle = listed.IndexOf(trnID)
+                                                      approval.GridViewTran.SelectRow(listed.IndexOf(trnID))
+                                                      Answers.Enqueue(DialogResult.Yes)
+                                                      approval.BtnApprove.PerformClick()
+                                                  End Sub)
+        Assert.Equal("A", CStr(StoreRows("FoUTFPositionTrn", "qUTFTrnID = '" & trnID & "'").Single()("Uploaded")))
         Dim grouping As New ObreRo.UcUTFGroupOrder
         Dim pending As String() = Nothing
         OpenTab(grouping, "UTF Order - Grouping", Sub()
