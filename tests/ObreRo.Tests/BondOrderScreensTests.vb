@@ -38,7 +38,7 @@ Public Class BondOrderScreensTests
                                              Answers.Enqueue(DialogResult.Cancel)
                                              Press(UC, "btnBondSave")
                                          End Sub)
-        Assert.Equal("Bond Order Sample 4.25% 2031", stockName)
+        Assert.Equal("Tenaga Nasional Berhad 4.25% 2031", stockName)
         ' Prices are per 100 nominal.
         Assert.Equal(Math.Round(units * 0.985, 2), CDbl(values(0)))
         Assert.Equal("OK", CStr(values(1)))

@@ -105,7 +105,7 @@ Public Class GridScreensTests
                                                      Dim productType As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbProductType")
                                                      productType.PerformClick(productType.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo))
                                                      productType.ClosePopup()
-                                                     productType.EditValue = "Product Type 1"
+                                                     productType.EditValue = "Equity"
                                                      Assert.Equal("EQT", productType.Text)
                                                      Find(Of DevExpress.XtraEditors.DateEdit)(oUC, "dtpTranDate").DateTime = New Date(2026, 3, 2)
                                                      Dim view As GridView = ViewOf(oUC, "gcTranList")

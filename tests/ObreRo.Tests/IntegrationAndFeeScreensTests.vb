@@ -355,7 +355,7 @@ Public Class IntegrationAndFeeScreensTests
         Assert.Equal({"PAYS5H01", "PAYS5H02", "PAYS5H03"}, listed.ToArray())
         Assert.Equal({"320.50", "150.00", "75.25"}, amounts.ToArray())
         Assert.Equal(1, refused.Count)
-        Assert.StartsWith("Bank Account (Agent Two commission) haven't set up.", refused(0))
+        Assert.StartsWith("Bank Account (Lim Wei Ming commission) haven't set up.", refused(0))
         Assert.Contains(Messages, Function(m) m.StartsWith("Batch ") AndAlso m.EndsWith(" done!"))
         Assert.Equal({"PAYS5H02"}, afterBatch.ToArray())
         Assert.Equal({"PAYS5H01", "PAYS5H03"}, StoreRows("BoAAAPaymentSettlementTrn").Where(Function(r) r.Table.Columns.Contains("qTranID") AndAlso Convert.ToString(r("qTranID")).StartsWith("PAYS5H")).Select(Function(r) Convert.ToString(r("qTranID"))).OrderBy(Function(x) x).ToArray())

@@ -26,7 +26,7 @@ Public Class JoinedFxScreensTests
                                                                                     End Sub)
                                                    Press(myUc, "btnList")
                                                    Assert.Equal("FXJGRP02", Find(Of TextEdit)(myUc, "txtGroupID").Text)
-                                                   Assert.Equal("Dealer Two", Find(Of TextEdit)(myUc, "txtTreasuryDealer").Text)
+                                                   Assert.Equal("Farid Ismail", Find(Of TextEdit)(myUc, "txtTreasuryDealer").Text)
                                                    Dim orders As GridControl = Find(Of GridControl)(myUc, "GridControl1")
                                                    Assert.Equal({"FXJCUR03"}, ListedIn(orders, "qCurTrnID").ToArray())
                                                    Assert.Equal({5000D}, ListedIn(orders, "BuyAmt").Select(Function(a) CDec(a)).ToArray())

@@ -122,7 +122,7 @@ Public Class JoinedPricingScreensTests
         Assert.StartsWith("UPF6R1(", title)
         Assert.Equal("1.5230", buyPrice)
         Assert.Equal({"Unit Creation Method", "Fee Calc. Method", "Management Fee Rate"}, parameters.ToArray())
-        Assert.Equal({"UPF6S01|Forms Record Equity Berhad|MYR|4,100.00"}, drilled.ToArray())
+        Assert.Equal({"UPF6S01|Harapan Jaya Berhad|MYR|4,100.00"}, drilled.ToArray())
         Assert.Equal({"Please key in number for Management Fee Rate!"}, refused.ToArray())
         Assert.Equal({"Updating Value Of Fee Calc. Method To: F", "Updated!", "Formula Saved Successfully."}, saved.ToArray())
         Assert.Equal("0.0125|0.0008", readBack)

@@ -234,7 +234,7 @@ Public Class PortfolioAndTranServiceScreensTests
         Assert.Equal(0, blockedMessages)
         Assert.Equal("2", CStr(first.Select("qTrnCode = 'SP'")(0)("SettLeg")))
         Assert.Equal("0", CStr(first.Select("qTrnCode = 'TRN01'")(0)("SettLeg")))
-        Assert.Equal("Transaction 1", CStr(first.Select("qTrnCode = 'TRN01'")(0)("TrnDesc")))
+        Assert.Equal("Placement", CStr(first.Select("qTrnCode = 'TRN01'")(0)("TrnDesc")))
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_Done & "!", Messages)
         Assert.Equal("1", CStr(again.Select("qTrnCode = 'TRN01'")(0)("SettLeg")))
         Assert.Equal("2", CStr(again.Select("qTrnCode = 'SP'")(0)("SettLeg")))

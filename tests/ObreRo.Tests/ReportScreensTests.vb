@@ -342,7 +342,7 @@ Public Class ReportScreensTests
                              Return ws.RowsUsed().Skip(1).Select(Function(r) r.Cell(col).GetString()).ToArray()
                          End Function
             Assert.Equal({"1155", "5347"}, listed("SecurityStatic", "qStockCode"))
-            Assert.Equal({"Excel Report Two Fund"}, listed("FundStatic", "FundName"))
+            Assert.Equal({"Dana Ekuiti Fund"}, listed("FundStatic", "FundName"))
             Assert.Equal({"XR2M01:2026-08-14T00:00:00", "XR2M01:2026-08-17T00:00:00", "XR2M02:2026-08-17T00:00:00"}, listed("MasterHistory", "qMasterID").Zip(listed("MasterHistory", "HistoryDate"), Function(m, d) m & ":" & d).ToArray())
             Assert.Equal({"XR2T02"}, listed("Transaction", "qEventTrxID"))
             Assert.Equal({"1.2", "1.204"}, listed("UnitPricing", "SellPrice"))

@@ -151,7 +151,7 @@ Public Class ScreensOfPiece3BondTests
                             Find(Of FendarenControls.FendarenLookUpEdit)(frm, "CmbStockCode").SetMyValue("H19FEQ1")
                             WizardButton(wizard, wizard.NextText).PerformClick()
                             trail.Add(wizard.SelectedPage.Name)
-                            Assert.Equal("Sample Plantation Berhad", Find(Of TextEdit)(frm, "TxtDupOriName").Text)
+                            Assert.Equal("Ladang Permai Berhad", Find(Of TextEdit)(frm, "TxtDupOriName").Text)
                             ' No new code, name or description: the page's rules keep it.
                             WizardButton(wizard, wizard.NextText).PerformClick()
                             trail.Add(wizard.SelectedPage.Name)

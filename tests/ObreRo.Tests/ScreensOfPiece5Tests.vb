@@ -366,7 +366,7 @@ Public Class ScreensOfPiece5Tests
         OpenTab(UC, "RadarAudit Report",
                 Sub()
                     Dim view As GridView = ViewOf(UC, "gcBreachTran")
-                    Assert.Equal({"Single issuer limit", "Sector limit"}, ShownIn(view, "Attribute").ToArray())
+                    Assert.Equal({"Sector limit", "Single issuer limit"}, ShownIn(view, "Attribute").ToArray())
                     Dim fromDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtTradeDate")
                     Assert.Equal(New Date(2026, 12, 9), fromDate.DateTime.Date)
                     Assert.Equal(New Date(2026, 12, 11), Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtEndDate").DateTime.Date)

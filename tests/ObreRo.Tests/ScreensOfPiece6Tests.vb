@@ -84,10 +84,10 @@ Public Class ScreensOfPiece6Tests
                                           uc.cmbFundCode.EditValue = "FUND04"
                                           uc.btnRefresh.PerformClick()
                                           Dim rows = CType(uc.gcCurHedge.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
-                                          Dim sample As DataRow = rows.Single(Function(r) Convert.ToString(r("FundName")) = "Hedge Sample Fund")
+                                          Dim sample As DataRow = rows.Single(Function(r) Convert.ToString(r("HedgeCurrency")) = "USD")
                                           Assert.Equal(-12300D, CDec(sample("OrderAmt")))
                                           Assert.Equal(0.9D, CDec(sample("TargetHedgeRatio")))
-                                          Dim over As DataRow = rows.Single(Function(r) Convert.ToString(r("FundName")) = "Hedge Sample Fund Over")
+                                          Dim over As DataRow = rows.Single(Function(r) Convert.ToString(r("HedgeCurrency")) = "SGD")
                                           Assert.Equal(5100D, CDec(over("OrderAmt")))
                                           Assert.Equal(GetType(Boolean), CType(uc.gcCurHedge.DataSource, DataTable).Columns("Select").DataType)
                                           uc.chkAll.Checked = True
@@ -650,7 +650,7 @@ Public Class ScreensOfPiece6Tests
                                   nextButton.PerformClick()
                                   frmLCDNCD.btnProcess.PerformClick()
                               End Sub)
-        Assert.Equal("Wizard Sample Bond", nameShown)
+        Assert.Equal("Kiara Capital 3.95% 2029", nameShown)
         Assert.Equal(New Date(2026, 9, 15), lcdShown)
         Assert.Equal("WPGBondSecurity", pageAfterCancel)
         Assert.Equal("WPGBndCouponTrn", pageAfterNext)

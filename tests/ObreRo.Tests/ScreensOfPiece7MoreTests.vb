@@ -58,13 +58,13 @@ Public Class ScreensOfPiece7MoreTests
                                                 Press(_uc, "BtnExcel")
                                             End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({"Overview Seven A Bhd"}, StocksIn(grp1))
+        Assert.Equal({"Sinar Timur Berhad"}, StocksIn(grp1))
         Assert.Equal(1000D, CDec(grp1.Rows(0)("FUND01")))
         Assert.Equal(500D, CDec(grp1.Rows(0)("FUND02")))
-        Assert.Equal({"Overview Seven B Bhd"}, StocksIn(grp2))
+        Assert.Equal({"Bayu Laut Berhad"}, StocksIn(grp2))
         Using stream As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.Read)
             Dim sheet As NPOI.SS.UserModel.ISheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0)
-            Assert.Equal("Overview Seven A Bhd", sheet.GetRow(1).GetCell(0).StringCellValue)
+            Assert.Equal("Sinar Timur Berhad", sheet.GetRow(1).GetCell(0).StringCellValue)
         End Using
     End Sub
 
@@ -72,7 +72,7 @@ Public Class ScreensOfPiece7MoreTests
     <Fact>
     Public Sub BondOverviewShowsOnlyTheGroupsBonds()
         Dim shown As List(Of DataTable) = OverviewOf("BND", "Bond-Overall View", "GRP01", "GRP02")
-        Assert.Equal({"Overview Seven Bond 2030"}, StocksIn(shown(0)))
+        Assert.Equal({"Sinar Timur 4.35% 2030"}, StocksIn(shown(0)))
         Assert.Equal(200000D, CDec(shown(0).Rows(0)("FUND01")))
         Assert.Empty(StocksIn(shown(1)))
     End Sub
@@ -81,7 +81,7 @@ Public Class ScreensOfPiece7MoreTests
     <Fact>
     Public Sub CashOverviewShowsOnlyTheGroupsCash()
         Dim shown As List(Of DataTable) = OverviewOf("CSH", "Cash-Overall View", "GRP01")
-        Assert.Equal({"Overview Seven Deposit"}, StocksIn(shown(0)))
+        Assert.Equal({"Fixed deposit MYR Gamma Bank"}, StocksIn(shown(0)))
         Assert.Equal(75000D, CDec(shown(0).Rows(0)("FUND02")))
     End Sub
 

@@ -298,9 +298,9 @@ Public Class ScreensOfPiece9Tests
                     DoubleClickGrid(grid)
                 End Sub)
         Assert.Empty(Messages)
-        Assert.Equal("Balanced Growth 91", CStr(overview.Select("qStrategyCode = 'STRG91'")(0)("StrategyName")))
+        Assert.Equal("Balanced Growth", CStr(overview.Select("qStrategyCode = 'STRG91'")(0)("StrategyName")))
         Assert.Equal(1, overview.Select("qStrategyCode = 'STRG92'").Length)
-        Assert.Equal("Model: STRG91 - Balanced Growth 91", title)
+        Assert.Equal("Model: STRG91 - Balanced Growth", title)
         Assert.Equal({"FUND01", "FUND02"}, funds.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode"))).OrderBy(Function(c) c).ToArray())
     End Sub
 

@@ -33,7 +33,7 @@ Public Class SdfServiceScreensTests
                     view.SetRowCellValue(row, "ScriptDesc", "not kept")
                     Answers.Enqueue(DialogResult.No)
                     strip.Items("btnSave1").PerformClick()
-                    Assert.Equal("SODEOD 2", ShownIn(view, "ScriptDesc")(ShownIn(view, "qScriptID").IndexOf("SCRIPT02")))
+                    Assert.Equal("Income accrual", ShownIn(view, "ScriptDesc")(ShownIn(view, "qScriptID").IndexOf("SCRIPT02")))
 
                     strip.Items("btnEdit1").PerformClick()
                     row = ShownIn(view, "qScriptID").IndexOf("SCRIPT02")
