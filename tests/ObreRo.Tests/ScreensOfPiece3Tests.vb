@@ -174,42 +174,45 @@ Public Class ScreensOfPiece3Tests
             bmp.Save(logo, System.Drawing.Imaging.ImageFormat.Png)
         End Using
         Dim oUC As New UCCompanyList
-        OpenTabCheckingLoad(oUC, "Company", Sub()
-                                Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                Assert.Contains("FDR", ListedIn(grid._Grid, "qCompanyID"))
-                                Dim refusedOn As String = Nothing, finishedOn As String = Nothing
-                                WhenShown(Of FormCompanyWizard)(Sub(f)
-                                                                    Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
-                                                                    WizardButton(wizard, wizard.NextText).PerformClick()
-                                                                    ' Nothing entered: the page's rules keep it.
-                                                                    WizardButton(wizard, wizard.NextText).PerformClick()
-                                                                    refusedOn = wizard.SelectedPage.Name
-                                                                    Find(Of TextEdit)(f, "txtCompanyID").Text = companyID
-                                                                    Find(Of TextEdit)(f, "txtCompanyCode").Text = companyID
-                                                                    Find(Of TextEdit)(f, "txtCompanyName").Text = "Test Company " & companyID
-                                                                    Find(Of TextEdit)(f, "txtRegisterNo").Text = "201901000123"
-                                                                    Find(Of TextEdit)(f, "txtBizType").Text = "Asset Management"
-                                                                    Pick(f, "CmbCountryID", "MY")
-                                                                    Dim logoEdit As ButtonEdit = Find(Of ButtonEdit)(f, "btnCompanyLogo")
-                                                                    ChooseFile(logo)
-                                                                    logoEdit.PerformClick(logoEdit.Properties.Buttons(0))
-                                                                    WizardButton(wizard, wizard.NextText).PerformClick()
-                                                                    finishedOn = wizard.SelectedPage.Name
-                                                                    WizardButton(wizard, wizard.FinishText).PerformClick()
-                                                                End Sub)
-                                grid._ToolBar.Items("BtnNew1").PerformClick()
-                                Assert.Equal("CompanyMainPage", refusedOn)
-                                Assert.Equal("CompletionWizardPage", finishedOn)
-                                Assert.Contains(MYLanguage.Str_SuccessfullySaved, Messages)
-                                Assert.Contains(companyID, ListedIn(grid._Grid, "qCompanyID"))
-                                Dim saved As DataRow = StoreRows("aaAAACompanySdf").Single(Function(r) Convert.ToString(r("qCompanyID")) = companyID)
-                                Assert.Equal("Test Company " & companyID, Convert.ToString(saved("CompanyName")))
-                                Assert.Equal("MY", Convert.ToString(saved("qCountryID")))
-                                ' The logo chosen is kept (the store holds binary columns as base64 text).
-                                Assert.Equal(Convert.ToBase64String(IO.File.ReadAllBytes(logo)), Convert.ToString(saved("CompanyLogo")))
-                            End Sub)
-        ' An image left in the temporary folder stalls Mono's file dialogs opened there later (thumbnails).
-        IO.File.Delete(logo)
+        Try
+            OpenTabCheckingLoad(oUC, "Company", Sub()
+                                    Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                    Assert.Contains("FDR", ListedIn(grid._Grid, "qCompanyID"))
+                                    Dim refusedOn As String = Nothing, finishedOn As String = Nothing
+                                    WhenShown(Of FormCompanyWizard)(Sub(f)
+                                                                        Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
+                                                                        WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                        ' Nothing entered: the page's rules keep it.
+                                                                        WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                        refusedOn = wizard.SelectedPage.Name
+                                                                        Find(Of TextEdit)(f, "txtCompanyID").Text = companyID
+                                                                        Find(Of TextEdit)(f, "txtCompanyCode").Text = companyID
+                                                                        Find(Of TextEdit)(f, "txtCompanyName").Text = "Test Company " & companyID
+                                                                        Find(Of TextEdit)(f, "txtRegisterNo").Text = "201901000123"
+                                                                        Find(Of TextEdit)(f, "txtBizType").Text = "Asset Management"
+                                                                        Pick(f, "CmbCountryID", "MY")
+                                                                        Dim logoEdit As ButtonEdit = Find(Of ButtonEdit)(f, "btnCompanyLogo")
+                                                                        ChooseFile(logo)
+                                                                        logoEdit.PerformClick(logoEdit.Properties.Buttons(0))
+                                                                        WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                        finishedOn = wizard.SelectedPage.Name
+                                                                        WizardButton(wizard, wizard.FinishText).PerformClick()
+                                                                    End Sub)
+                                    grid._ToolBar.Items("BtnNew1").PerformClick()
+                                    Assert.Equal("CompanyMainPage", refusedOn)
+                                    Assert.Equal("CompletionWizardPage", finishedOn)
+                                    Assert.Contains(MYLanguage.Str_SuccessfullySaved, Messages)
+                                    Assert.Contains(companyID, ListedIn(grid._Grid, "qCompanyID"))
+                                    Dim saved As DataRow = StoreRows("aaAAACompanySdf").Single(Function(r) Convert.ToString(r("qCompanyID")) = companyID)
+                                    Assert.Equal("Test Company " & companyID, Convert.ToString(saved("CompanyName")))
+                                    Assert.Equal("MY", Convert.ToString(saved("qCountryID")))
+                                    ' The logo chosen is kept (the store holds binary columns as base64 text).
+                                    Assert.Equal(Convert.ToBase64String(IO.File.ReadAllBytes(logo)), Convert.ToString(saved("CompanyLogo")))
+                                End Sub)
+        Finally
+            ' An image left in the temporary folder stalls Mono's file dialogs opened there later (thumbnails).
+            IO.File.Delete(logo)
+        End Try
     End Sub
 
     <Fact>
