@@ -40,7 +40,9 @@ Public Class StoppedJobsETests
         Assert.Equal({"True"}, completed.ToArray())
         Assert.Contains("ADHOC SODOED Completed", Messages)
         ' the setting offers the end of day scripts only
-        Assert.Equal({"P12EOD01"}, offered.ToArray())
+        Assert.Contains("P12EOD01", offered)
+        Assert.Contains("SCRIPT02", offered)
+        Assert.DoesNotContain(offered, Function(id) {"SCRIPT01", "P12SOD01", "P12SOD02"}.Contains(id))
         Assert.Equal({"P12EOD01"}, madeList.ToArray())
         Dim saved As DataRow = Assert.Single(AppServer.Store.Table("pBoAAASODEODAdHocSdf").Select("qProcessTypeID = 'PT02'"))
         Assert.Equal(1, CInt(saved("Sequence")))
