@@ -258,6 +258,13 @@ Public Module LimitStore
         Return row.Table.Columns.Contains("MatchStatus") AndAlso s_Matched.Contains(If(Text(row("MatchStatus")), ""))
     End Function
 
+    ''' <summary>The holdings on the date of the positions matching the (column, value) pairs: the last
+    ''' row up to that day of each position's history (BoAAAPositionMstHst).</summary>
+    Public Function HoldingsOn(ByVal onDate As Date, ByVal ParamArray columnValues() As Object) As DataRow()
+        Return StoreRows("BoAAAPositionMstHst", columnValues).Select().Where(Function(r) InRange(r, "HistoryDate", Date.MinValue, onDate)).GroupBy(Function(r) Text(r("qMasterID"))) _
+            .Select(Function(held) held.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()).ToArray()
+    End Function
+
     ''' <summary>
     ''' Pairs the uploaded holdings of the counterparty (BoAAAPHMTempTrn) with the fund's stored
     ''' holding on the value date (AdjUFV: each holding's last BoAAAPositionMstHst row on or before it,
@@ -281,8 +288,7 @@ Public Module LimitStore
                 row("MatchStatus") = "ME"
                 row("DiffCheck") = extUFV
             Else
-                Dim holding As DataRow() = StoreRows("BoAAAPositionMstHst", "qFundCode", fund, "qStockCode", stock).Select().Where(Function(r) InRange(r, "HistoryDate", Date.MinValue, valueDate)) _
-                    .GroupBy(Function(r) Text(r("qMasterID"))).Select(Function(g) g.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()).ToArray()
+                Dim holding As DataRow() = HoldingsOn(valueDate, "qFundCode", fund, "qStockCode", stock)
                 If holding.Length = 0 OrElse Not holding(0).Table.Columns.Contains("UnitFaceValue") Then
                     row("MatchStatus") = "MR"
                     row("DiffCheck") = extUFV

@@ -210,8 +210,8 @@ Namespace Services
         End Function
 
         Public Function GetExchangeRateMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal BuySell As String, ByVal DtTradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateMultiFund
-            ' Each fund's row gets the rate of the stock's currency to the fund's: the store keeps no
-            ' rates, so 1, as UtilityService.GetExchangeRate answers.
+            ' Each fund's row gets the rate of the stock's currency to the fund's: 1, as
+            ' UtilityService.GetExchangeRate answers every rate.
             For Each row As DataRow In DT.Rows
                 If row.RowState <> DataRowState.Deleted Then row("ERate") = 1
             Next

@@ -243,8 +243,7 @@ Namespace Services
         ''' <summary>The holdings of the stock on the date: the last row up to that day of each position's
         ''' history (BoAAAPositionMstHst), where it holds units.</summary>
         Private Shared Function HoldingsAt(ByVal stockCode As String, ByVal onDate As Date) As DataRow()
-            Return Table("BoAAAPositionMstHst").Select().Where(Function(r) Same(r("qStockCode"), stockCode) AndAlso InRange(r, "HistoryDate", Date.MinValue, onDate)).GroupBy(Function(r) Text(r("qMasterID"))) _
-                .Select(Function(held) held.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()).Where(Function(r) Num(r("UnitFaceValue")) > 0).ToArray()
+            Return HoldingsOn(onDate, "qStockCode", stockCode).Where(Function(r) Num(r("UnitFaceValue")) > 0).ToArray()
         End Function
 
         Public Function GetIncomeDistMethodByFundByStock(ByVal FundCode As String, ByVal StockCode As String) As DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable Implements IRadarUTFService.GetIncomeDistMethodByFundByStock

@@ -76,8 +76,7 @@ Namespace Services
                 Dim holdDate As Date = If(rate("TBasis") = 0, Calendar.AddWorkDays(evtExDate, -1), evtExDate)
                 Dim booked As New List(Of String)
                 If Cycle = 0 AndAlso Not Table("BoAAAPositionTrn").Select().Any(Function(r) r.Table.Columns.Contains("qEvtDeclareID") AndAlso Same(r("qEvtDeclareID"), Text(decl("qEvtDeclareID")))) Then
-                    For Each held In Table("BoAAAPositionMstHst").Select().Where(Function(r) Same(r("qStockCode"), stock) AndAlso InRange(r, "HistoryDate", Date.MinValue, holdDate)).GroupBy(Function(r) Text(r("qMasterID")))
-                        Dim last As DataRow = held.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()
+                    For Each last As DataRow In HoldingsOn(holdDate, "qStockCode", stock)
                         Dim units As Decimal = CDec(Num(last("UnitFaceValue")))
                         If units <= 0 Then Continue For
                         Dim taxable As Decimal = Math.Round(units * rate("DivRate") / 100, 2)
