@@ -265,12 +265,14 @@ Public Class IntegrationAndFeeScreensTests
 
     ' PORTFOLIO > Integration: Bloomberg AIM: each feed shows its last logged run; a reverse repo
     ' feed already run is stopped, a bond feed already run asks before importing again (declined
-    ' here), and an equity feed not yet run imports without asking.
+    ' here), and an equity feed not yet run imports without asking; the NAV export (a plain stand-in)
+    ' ends done and shows as its last run.
     <Fact>
     Public Sub BloombergAimShowsLastRunsAndGuardsFeedsAlreadyImported()
         SignIn()
         Dim frmTemp As Object = New ObreRo.FormBloombergAIM
         Dim bondRun As String = Nothing, bondColor As System.Drawing.Color, mmRun As String = Nothing
+        Dim navBefore As String = Nothing, navAfter As String = Nothing
         OpenDialog(CType(frmTemp, XtraForm), Sub()
                                                  Dim form As Form = CType(frmTemp, Form)
                                                  bondRun = Find(Of Label)(form, "LblBndLastRunTime").Text
@@ -280,11 +282,17 @@ Public Class IntegrationAndFeeScreensTests
                                                  Answers.Enqueue(DialogResult.No)
                                                  Press(form, "BtnInBndFeed")
                                                  Press(form, "BtnInEqtFeed")
+                                                 navBefore = Find(Of Label)(form, "LblNAVLastRunTime").Text
+                                                 Press(form, "BtnOutNAV")
+                                                 navAfter = Find(Of Label)(form, "LblNAVLastRunTime").Text
                                              End Sub)
         Assert.EndsWith(vbCrLf & "14 bond trade(s)", bondRun)
         Assert.Equal(System.Drawing.Color.Green, bondColor)
         Assert.Equal("-", mmRun)
-        Assert.Equal(2, Messages.Count)
+        Assert.Equal("-", navBefore)
+        Assert.NotEqual("-", navAfter)
+        Assert.Equal(3, Messages.Count)
+        Assert.Equal("NAV record(s) exported.", Messages(2))
         Assert.Equal("Transaction(s) imported at 2026-12-14 09:15:00.", Messages(0))
         Assert.EndsWith("Do you want to overwrite it by import again?", Messages(1))
     End Sub

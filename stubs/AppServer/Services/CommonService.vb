@@ -37,23 +37,34 @@ Namespace Services
         Public Sub ImportTranXML(ByVal CSH As String, ByVal DtBizDate As Date, ByVal errorMessage As String) Implements ICommonService.ImportTranXML
             ' Plain stand-in: the transactions come from the Bloomberg feed's XML files, which are not here. The import is
             ' logged as the screen reads it back (the last import of that kind, for the overwrite question).
-            Store.Insert("aaAAAAuditLog", "ActionType", "IMPORT", "TableName", CSH, "StatementValues", Text(DtBizDate), "Module", "BLOOMBERG", "ActionDate", Date.Now)
+            LogBloombergRun("IMPORT", CSH, DtBizDate)
         End Sub
 
+        ''' <summary>Logs a Bloomberg AIM import or export of that kind as the screen reads its last run back (and answers True).</summary>
+        Private Function LogBloombergRun(ByVal actionType As String, ByVal kind As String, ByVal bizDate As Date) As Boolean
+            Store.Insert("aaAAAAuditLog", "ActionType", actionType, "TableName", kind, "StatementValues", Text(bizDate), "Module", "BLOOMBERG", "ActionDate", Date.Now)
+            Return True
+        End Function
+
         Public Function GenerateBPAM_IncFile(ByVal ErrMsg As String) As Boolean Implements ICommonService.GenerateBPAM_IncFile
-            Return False
+            ' Plain stand-in: the bond price file is written for the outside Bloomberg AIM system, which is not here.
+            ' The export is logged as the screen reads its last run back (it takes no business date: the day's).
+            Return LogBloombergRun("EXPORT", "BPAM", Date.Today)
         End Function
 
         Public Function GenerateNAV_IncFile(ByVal DtBizDate As Date, ByVal ErrMsg As String) As Boolean Implements ICommonService.GenerateNAV_IncFile
-            Return False
+            ' Plain stand-in: the fund value file is written for the outside Bloomberg AIM system; the export is logged.
+            Return LogBloombergRun("EXPORT", "NAV", DtBizDate)
         End Function
 
         Public Function GenerateINJWTD_IncFile(ByVal DtBizDate As Date, ByVal ErrMsg As String) As Boolean Implements ICommonService.GenerateINJWTD_IncFile
-            Return False
+            ' Plain stand-in: the injection and withdrawal file is written for the outside Bloomberg AIM system; the export is logged.
+            Return LogBloombergRun("EXPORT", "INJWTD", DtBizDate)
         End Function
 
         Public Function GenerateConsolidatedEFMFile(ByVal DtBizDate As Date, ByVal ErrMsg As String) As Boolean Implements ICommonService.GenerateConsolidatedEFMFile
-            Return False
+            ' Plain stand-in: the consolidated EFM trade file is written for the outside Bloomberg AIM system; the export is logged.
+            Return LogBloombergRun("EXPORT", "EFM", DtBizDate)
         End Function
 
         Public Function GetFoIntBloombergAIMTrnByDate(ByVal DtBizDate As Date) As DsProGenFo.FoIntBloombergAIMTrnDataTable Implements ICommonService.GetFoIntBloombergAIMTrnByDate

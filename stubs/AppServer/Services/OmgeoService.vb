@@ -40,6 +40,7 @@ Namespace Services
         End Function
 
         Public Function IsSystemReady() As Boolean Implements IOmgeoService.IsSystemReady
+            ' Plain stand-in: the readiness of the outside Omgeo CTM system, which is not here; answers ready.
             Return True
         End Function
 

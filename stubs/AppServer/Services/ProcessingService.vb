@@ -140,10 +140,12 @@ Namespace Services
         End Sub
 
         Public Function GenAdHocMJ(ByVal FundGrp As String, ByVal AdHocDate As Date, ByVal PostJournal As Integer, ByVal AdHocAmt As Double, ByVal AdHocCurrency As String, ByVal FeeType As Double) As Boolean Implements IProcessingService.GenAdHocMJ
+            ' Plain stand-in: the ad hoc fee journal follows accrual rules only the server holds; nothing is posted here.
             Return True
         End Function
 
         Public Function GenerateBloombergIntegrationUnits(ByVal Startdate As Date, ByVal Remarks As String) As Boolean Implements IProcessingService.GenerateBloombergIntegrationUnits
+            ' Plain stand-in: the units are generated for the outside Bloomberg feed, which is not here; nothing is done.
             Return True
         End Function
 
@@ -192,6 +194,7 @@ Namespace Services
         End Sub
 
         Public Function GenPMEOMFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal PostJournal As Integer, ByVal p3 As String, ByVal EndDate2 As Date, ByVal p5 As String, ByVal FundCoID As String) As Boolean Implements IProcessingService.GenPMEOMFeeAccrual
+            ' Plain stand-in: the month-end management fee accrual follows rules only the server holds; nothing is posted here.
             Return True
         End Function
 
@@ -201,6 +204,7 @@ Namespace Services
         End Sub
 
         Public Function GenWrapFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal p2 As Integer, ByVal p3 As String, ByVal EndDate2 As Date, ByVal p5 As Double, ByVal FundCoID As String, ByVal PostDate As Date) As Boolean Implements IProcessingService.GenWrapFeeAccrual
+            ' Plain stand-in: the wrap fee accrual follows rules only the server holds; nothing is posted here.
             Return True
         End Function
 
@@ -358,6 +362,7 @@ Namespace Services
         End Sub
 
         Public Function RollGLCode(ByVal FundCode As String, ByVal Startdate As Date, ByVal Enddate As Date) As Boolean Implements IProcessingService.RollGLCode
+            ' Plain stand-in: the roll of the ledger codes is the server's end-of-day rule; nothing is done here.
             Return True
         End Function
 

@@ -130,6 +130,7 @@ Namespace Services
         End Function
 
         Public Function GetLNKStatusDesc(ByVal Status As String) As String Implements IRadarDerivativeService.GetLNKStatusDesc
+            ' Plain stand-in: the linked note statuses' descriptions are the server's own and no table here holds them.
             Return ""
         End Function
 

@@ -7,6 +7,7 @@ Namespace Services
         Implements IRadarReportService
 
         Public Function GetConnectionInfo() As String() Implements IRadarReportService.GetConnectionInfo
+            ' Plain stand-in: the report database's connection details; no SQL Server runs here, so nothing answers there.
             Return New String() {"Data Source=localhost", "Initial Catalog=Fendaren", "User ID=report", "Password="}
         End Function
 
@@ -88,6 +89,7 @@ Namespace Services
         End Function
 
         Public Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal p5 As String) As Integer Implements IRadarReportService.SplitReportPreviewByKeyAndExport
+            ' Plain stand-in: the server's report engine renders and splits the reports, which is not here; none is exported.
             Return 0
         End Function
 
@@ -395,7 +397,10 @@ Namespace Services
 
 
         Public Function GenerateDailySchedulerReport(ByVal cmbExportType As String, ByVal dtpStartdate As String, ByVal v_sErr As String) As Boolean Implements IRadarReportService.GenerateDailySchedulerReport
-            Return False
+            ' Plain stand-in: the scheduled reports are rendered by the server's report engine, which is not here. The run
+            ' is logged as ImportTranXML logs an import.
+            Store.Insert("aaAAAAuditLog", "ActionType", "EXPORT", "TableName", "DAILYSCHEDULER", "StatementValues", dtpStartdate, "Module", "REPORT", "ActionDate", Date.Now)
+            Return True
         End Function
 
         Public Function GetDxReportTreeListWithPermission(ByVal u_id As String) As dsClReportWizard._ReportWizardTreeDataTable Implements IRadarReportService.GetDxReportTreeListWithPermission

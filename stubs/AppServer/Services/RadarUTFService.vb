@@ -57,6 +57,8 @@ Namespace Services
         End Function
 
         Public Function GenerateRSPDeductionFile(ByVal U_ID As String) As String Implements IRadarUTFService.GenerateRSPDeductionFile
+            ' Plain stand-in: the deduction file is for the bank's outside direct debit system; no file type is set up
+            ' for it here, so the text is empty (the screen says there is none to process).
             Return ""
         End Function
 

@@ -20,6 +20,7 @@ Namespace Services
         End Sub
 
         Public Function AutoWrapFeeBalSetOff() As Boolean Implements ISDFAccoutingService.AutoWrapFeeBalSetOff
+            ' Plain stand-in: the set-off of wrap fee balances follows rules only the server holds; nothing is posted here.
             Return True
         End Function
 

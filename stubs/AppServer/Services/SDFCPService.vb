@@ -113,6 +113,7 @@ Namespace Services
         End Sub
 
         Public Function GenerateAgentOverrideHistory(ByVal BizDate As Date, ByVal arg1 As Date, ByVal arg2 As String, ByVal arg3 As Boolean, ByVal arg4 As String, ByVal arg5 As String, ByVal covenantCode As String) As Boolean Implements ISDFCPService.GenerateAgentOverrideHistory
+            ' Plain stand-in: the agents' override history follows the covenant rules only the server holds; nothing is kept here.
             Return True
         End Function
 
