@@ -77,6 +77,16 @@ Public Module SdfStore
         Return result
     End Function
 
+    ''' <summary>The fund's agent: the one of its latest agent history row (_AgentFundHst), else the fund's own (aaAAAFundSdf).</summary>
+    Public Function FundAgent(ByVal fundCode As String) As String
+        Dim history As DataTable = Table("_AgentFundHst")
+        If history.Columns.Contains("qFundCode") Then
+            Dim latest As DataRow = history.Select("qFundCode = '" & fundCode.Replace("'", "''") & "'", "EffectiveDate DESC").FirstOrDefault()
+            If latest IsNot Nothing Then Return Text(latest("qAgentCode"))
+        End If
+        Return Desc("AgentCode", "aaAAAFundSdf", "qFundCode", fundCode)
+    End Function
+
     Private Function MatchesPattern(ByVal row As DataRow, ByVal columnValues() As Object) As Boolean
         For i As Integer = 0 To columnValues.Length - 2 Step 2
             Dim column As String = CStr(columnValues(i))

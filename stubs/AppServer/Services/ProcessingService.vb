@@ -169,18 +169,19 @@ Namespace Services
         End Sub
 
         Public Sub GenerateSBLBillingArchiveMst(ByVal p0 As String, ByVal CPCode As String, ByVal AccDate As Date, ByVal SettDate As Date, ByVal AccDate2 As Date, ByVal Remarks As String) Implements IProcessingService.GenerateSBLBillingArchiveMst
-            ' Each pending billing of the lending agent (CPCode, "%%" for all) is generated: a billing event on its SBL
-            ' position on the accounting date, settled on the settlement date, listed as billed (2), and no longer pending.
-            For Each pending As DataRow In PlainRows("SBLBillingAmountTrn", "qCPCode", AllOr(CPCode)).Rows
+            ' Each pending billing of the lending agent (CPCode, "%%" for all) for the accounting date's month (its month
+            ' end in it) is generated: a billing event on its SBL position on the accounting date, settled on the settlement
+            ' date, listed as billed (2), and no longer pending.
+            Dim monthEnd As Date = New Date(AccDate.Year, AccDate.Month, 1).AddMonths(1).AddDays(-1)
+            For Each pending As DataRow In PlainRows("SBLBillingAmountTrn", "qCPCode", AllOr(CPCode)).Rows.Cast(Of DataRow).Where(Function(r) InRange(r, "MonthEndDate", New Date(AccDate.Year, AccDate.Month, 1), monthEnd))
                 Dim eventID As String = NextNo("SBB")
-                Dim monthEnd As Date = New Date(AccDate.Year, AccDate.Month, 1).AddMonths(1).AddDays(-1)
                 Insert("BoAAAPositionTrn", "qEventTrxID", eventID, "qMasterID", pending("qMasterID"), "qProductType", "SBL", "qFundCode", pending("qFundCode"), "qStockCode", pending("qStockCode"),
                        "qCPCode", pending("qCPCode"), "AccDate", AccDate, "PayDate", SettDate, "SCNetProceed", pending("BillingAmt"), "Remarks", Remarks)
                 Insert("v_BoAAAPositionTrnXtra", "qEventTrxID", eventID, "qMasterID", pending("qMasterID"), "qFundCode", pending("qFundCode"), "qStockCode", pending("qStockCode"), "qCPCode", pending("qCPCode"),
                        "AccDate", AccDate, "MonthEndDate", monthEnd, "SCNetProceed", pending("BillingAmt"), "BillingAmt", pending("BillingAmt"), "TranExpenses", pending("TranExpenses"),
                        "SettCurrency", pending("SettCurrency"), "CurrExchgRate", pending("CurrExchgRate"), "Remarks", Remarks, "CshRollOverFlag", 2)
+                Delete("SBLBillingAmountTrn", "qEventTrxID", pending("qEventTrxID"))
             Next
-            Delete("SBLBillingAmountTrn", "qCPCode", AllOr(CPCode))
         End Sub
 
         Public Sub GenerateSpecialIndex(ByVal DTIndex As DataTable, ByVal GenStartDate As Date, ByVal GenEndDate As Date, ByVal p3 As String) Implements IProcessingService.GenerateSpecialIndex

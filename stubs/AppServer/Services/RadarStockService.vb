@@ -21,7 +21,8 @@ Namespace Services
         End Function
 
         Public Function CheckPendingPoolAllocationCount() As Integer Implements IRadarStockService.CheckPendingPoolAllocationCount
-            Return 0
+            ' The pool fund trades not allocated yet (their allocation summary Pending).
+            Return Listing("PoolFundAllocationSummary", "AlloStatus", "Pending").Rows.Count
         End Function
 
         Public Sub ClearOutdatedManualEvent(ByVal LstBoBizDate As Date) Implements IRadarStockService.ClearOutdatedManualEvent
@@ -190,7 +191,10 @@ Namespace Services
         End Function
 
         Public Function GetCTMDownloadTradeCountByBrokerByCycle(ByVal qCPCode As String, ByVal LocalForeign As Integer) As Integer Implements IRadarStockService.GetCTMDownloadTradeCountByBrokerByCycle
-            Return 0
+            ' The broker's trades downloaded from CTM (order group CTM) of the cycle's business day, as
+            ' DeleteAllCTMDownloadByBrokerByCycle clears them.
+            Dim tradeDate As Date = Calendar.BizDate(LocalForeign, 0)
+            Return Table("FoEqtPositionTrn").Select().Count(Function(r) Matches(r, {"OrderGrpID", "CTM", "qCPCode", qCPCode}) AndAlso InRange(r, "TradeDate", tradeDate, tradeDate))
         End Function
 
         Public Function GetCurrentHolding(ByVal FundCode As String, ByVal StockCode As String) As Double Implements IRadarStockService.GetCurrentHolding
@@ -198,11 +202,15 @@ Namespace Services
         End Function
 
         Public Function GetCurrentPurchaseLevel(ByVal DtTradeDate As Date) As Double Implements IRadarStockService.GetCurrentPurchaseLevel
-            Return 0
+            ' The day's net purchases: the trade date's equity orders, each its units x price / rate (as the order
+            ' screens value their grid), buys (SP) added and sells taken off.
+            Return Table("FoEqtPositionTrn").Select().Where(Function(r) InRange(r, "TradeDate", DtTradeDate, DtTradeDate)) _
+                .Sum(Function(r) If(Same(r("qTrnCode"), "SS"), -1, If(Same(r("qTrnCode"), "SP"), 1, 0)) * Num(r("OrderQty")) * Num(r("OrderPrice")) / If(Num(r("ExchgRateSF")) > 0, Num(r("ExchgRateSF")), 1))
         End Function
 
         Public Function GetCurrentThresholdTierAmt() As Double Implements IRadarStockService.GetCurrentThresholdTierAmt
-            Return 0
+            ' The amount of the lowest active threshold tier not triggered yet (0 when there is none).
+            Return Table("aaAAAThresholdTierSdf").Select().Where(Function(r) Same(r("ActiveFlag"), True) AndAlso Not Same(r("TriggerFlag"), True)).Select(Function(r) Num(r("Amount"))).DefaultIfEmpty(0).Min()
         End Function
 
         Public Function GetExchangeByStockCode(ByVal StockCode As String) As String Implements IRadarStockService.GetExchangeByStockCode
@@ -364,7 +372,22 @@ Namespace Services
         End Function
 
         Public Function GetFoTransByFundGrp(ByVal FundGrpCode As String, ByVal IndexBenchmark As String) As DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable Implements IRadarStockService.GetFoTransByFundGrp
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable, "qFundGrpCode", KeyOrAll(FundGrpCode))
+            ' The stored equity orders of the group's funds (aaAAAFundGrpAssignSdf), which the fund view adds to the
+            ' holdings, each with its stock's name, currency, asset class and sectors as the security master holds them
+            ' ("" where it holds none), the KLSE sector's name, rate 1 where none is stored, market value units x price
+            ' where none is stored, and 0 for what is not stored (allocation, index weight).
+            Dim funds As String() = PlainRows("aaAAAFundGrpAssignSdf", "qFundGrpCode", If(FundGrpCode, "")).Rows.Cast(Of DataRow).Select(Function(g) Text(g("qFundCode"))).ToArray()
+            Dim result As New DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable
+            For Each order As DataRow In Table("FoEqtPositionTrn").Select().Where(Function(r) funds.Contains(Text(r("qFundCode")), StringComparer.OrdinalIgnoreCase))
+                Dim stock As String = Text(order("qStockCode"))
+                Dim field = Function(c As String) If(order.Table.Columns.Contains(c), Num(order(c)), 0)
+                Dim master = Function(c As String) Desc(c, "aaAAASecuritySdf", "qStockCode", stock)
+                result.Rows.Add(field("AlloPrice"), field("AlloQty"), If(field("ExchgRateSF") > 0, field("ExchgRateSF"), 1), If(field("OrderMV") <> 0, field("OrderMV"), field("OrderQty") * field("OrderPrice")),
+                                field("OrderPrice"), field("OrderQty"), master("qAssetClass"), master("qIntSector"), master("qKLSESector"), stock, Text(order("qTrnCode")),
+                                Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", master("qKLSESector")), master("StockCurrency"), master("StockName"), 0)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetFundCashAvailable(ByVal FundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetFundCashAvailable

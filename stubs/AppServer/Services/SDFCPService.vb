@@ -45,7 +45,16 @@ Namespace Services
         End Function
 
         Public Function ChangeAgentProcess(ByVal AgentCode As String, ByVal AgentTo As String) As Boolean Implements ISDFCPService.ChangeAgentProcess
-            Return True
+            ' Every fund whose agent is AgentCode (SdfStore.FundAgent) goes to AgentTo from the business date, as
+            ' ChangeAgentProcessByFund moves one fund (its assets not transferred).
+            Dim funds As New Global.FendarenServiceRef.RS_SDFTran.dsSDFTran.spGetFundListByPrincipalNTypeDataTable
+            Dim history As DataTable = Table("_AgentFundHst")
+            Dim codes As IEnumerable(Of String) = Table("aaAAAFundSdf").Select().Select(Function(r) Text(r("qFundCode")))
+            If history.Columns.Contains("qFundCode") Then codes = codes.Concat(history.Select().Select(Function(r) Text(r("qFundCode"))))
+            For Each code As String In codes.Where(Function(c) c <> "").Distinct(StringComparer.OrdinalIgnoreCase).Where(Function(c) Same(FundAgent(c), AgentCode)).ToArray()
+                funds.Rows.Add(code, AgentCode, Desc("AgentName", "_AgentSdf", "qAgentCode", AgentCode))
+            Next
+            Return ChangeAgentProcessByFund(funds, AgentTo, Calendar.BizDate(0, 0), False)
         End Function
 
         Public Function ChangeAgentProcessByFund(ByVal dtFund As Global.FendarenServiceRef.RS_SDFTran.dsSDFTran.spGetFundListByPrincipalNTypeDataTable, ByVal AgentTo As String, ByVal EffectiveDate As Date, ByVal TransferAsset As Boolean) As Boolean Implements ISDFCPService.ChangeAgentProcessByFund

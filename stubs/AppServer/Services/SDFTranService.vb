@@ -51,15 +51,10 @@ Namespace Services
             ' with others, each with its agent: the one of the fund's latest agent history row, else the fund's own.
             Dim result As New dsSDFTran.spGetFundListByPrincipalNTypeDataTable
             Dim tagging As DataRow() = Table("aaAAAAmlaTaggingSdf").Select()
-            Dim history As DataTable = Table("_AgentFundHst")
             For Each fund As String In tagging.Where(Function(r) Same(r("Principal"), Principal)).Select(Function(r) Text(r("qFundCode"))).Distinct()
                 Dim holders As Integer = tagging.Where(Function(r) Same(r("qFundCode"), fund)).Select(Function(r) Text(r("Principal"))).Distinct().Count()
                 If (holders > 1) <> String.Equals(AccType, "JOINT", StringComparison.OrdinalIgnoreCase) Then Continue For
-                Dim agent As String = Desc("AgentCode", "aaAAAFundSdf", "qFundCode", fund)
-                If history.Columns.Contains("qFundCode") Then
-                    Dim latest As DataRow = history.Select("qFundCode = '" & fund.Replace("'", "''") & "'", "EffectiveDate DESC").FirstOrDefault()
-                    If latest IsNot Nothing Then agent = Text(latest("qAgentCode"))
-                End If
+                Dim agent As String = FundAgent(fund)
                 result.Rows.Add(fund, agent, Desc("AgentName", "_AgentSdf", "qAgentCode", agent))
             Next
             result.AcceptChanges()

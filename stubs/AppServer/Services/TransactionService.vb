@@ -49,8 +49,13 @@ Namespace Services
         End Function
 
         Public Sub ExecuteSBLMaturity(ByVal DtRecallDate As Date, ByVal DtSettleDate As Date, ByVal ParcelID As String, ByVal RecallQty As Double, ByVal RecallReturn As Integer) Implements ITransactionService.ExecuteSBLMaturity
-            ' Plain stand-in: recalling or returning units of a lending parcel (with its fees and interest
-            ' to the day) is the real server's own SBL maturity processing, whose rules are not here.
+            ' The units recalled (RecallReturn 0) or returned (1) of the parcel mature: a transaction of the parcel's SBL
+            ' position, trade code ZM, the units as sent, on the recall date and settled on the settlement date, unsettled;
+            ' GetSBLTotalMaturedUnitByMasterID sums them. No fee or interest is booked (that is the interest roll's).
+            Dim master As String = Desc("qMasterID", "BoAAAPositionMstHst", "ParcelID", ParcelID, "AND qProductType = 'SBL'")
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("SBM"), "qMasterID", master, "qProductType", "SBL", "qTrnCode", "ZM", "qFundCode", Desc("qFundCode", "BoAAAPositionMstHst", "qMasterID", master),
+                   "qStockCode", Desc("qStockCode", "BoAAAPositionMstHst", "qMasterID", master), "qCPCode", Desc("qCPCode", "BoAAAPositionMstHst", "qMasterID", master),
+                   "TradeDate", DtRecallDate, "AccDate", DtRecallDate, "PayDate", DtSettleDate, "UnitFaceValue", RecallQty, "Remarks", If(RecallReturn = 1, "Return", "Recall"), "SettFlag", "0")
         End Sub
 
         Public Sub GenerateCorpEvt(ByVal arg0 As Boolean, ByVal ExDate As Date, ByVal EvtID As String, ByVal Cycle As Integer, ByRef MsgReturn As String, ByVal Curr As String) Implements ITransactionService.GenerateCorpEvt
@@ -205,7 +210,8 @@ Namespace Services
         End Function
 
         Public Function GetFoAAATransactionTrn_ErrorCount() As Double Implements ITransactionService.GetFoAAATransactionTrn_ErrorCount
-            Return 0
+            ' The imported transactions in error, as GetFoAAATransactionTrn_Error lists them.
+            Return GetFoAAATransactionTrn_Error().Rows.Count
         End Function
 
         Public Function GetFoAAATransactionTrnByUploadFlagEXC() As DsProGenFo.FoAAATransactionTrnDataTable Implements ITransactionService.GetFoAAATransactionTrnByUploadFlagEXC
@@ -250,7 +256,14 @@ Namespace Services
         End Function
 
         Public Function GetSBLBillingTran(ByVal CPCode As String, ByVal AccDate As Date) As dsProLenBo.SBLBillingAmountTrnDataTable Implements ITransactionService.GetSBLBillingTran
-            Return ListRows(New dsProLenBo.SBLBillingAmountTrnDataTable, "qCPCode", KeyOrAll(CPCode))
+            ' The agent's pending billings of the accounting date's month (their month end in it).
+            Dim monthStart As New Date(AccDate.Year, AccDate.Month, 1)
+            Dim result As dsProLenBo.SBLBillingAmountTrnDataTable = ListRows(New dsProLenBo.SBLBillingAmountTrnDataTable, "qCPCode", KeyOrAll(CPCode))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not InRange(row, "MonthEndDate", monthStart, monthStart.AddMonths(1).AddDays(-1)) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetSBLGeneratedTran(ByVal AccDate As Date, ByVal StockCode As String, ByVal CPCode As String) As dsProLenBo.v_BoAAAPositionTrnXtraDataTable Implements ITransactionService.GetSBLGeneratedTran
@@ -272,7 +285,8 @@ Namespace Services
         End Function
 
         Public Function GetSBLTotalMaturedUnitByMasterID(ByVal MasterID As String) As Decimal Implements ITransactionService.GetSBLTotalMaturedUnitByMasterID
-            Return 0
+            ' The units of the SBL position recalled or returned so far (its maturities, trade code ZM).
+            Return Math.Abs(SumOf("BoAAAPositionTrn", "UnitFaceValue", "qMasterID", MasterID, "qProductType", "SBL", "qTrnCode", "ZM"))
         End Function
 
         Public Function GetTotalSBLUnitByFundByStock(ByVal FundCode As String, ByVal StockCode As String) As Decimal Implements ITransactionService.GetTotalSBLUnitByFundByStock

@@ -171,7 +171,14 @@ Namespace Services
         End Function
 
         Public Function GetUnitPricingFundByDate(ByVal ValDate As Date, ByVal Currency As String, ByVal Cycle As Integer, ByVal CloseFlagList As String, ByVal LastPrice As Integer, ByVal Foreign As String, ByVal UTFlag As String) As DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable Implements IUnitPricingService.GetUnitPricingFundByDate
-            Return WithFundNameAndLastDate(WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable, "qValDate", ValDate.Date, "qCurrencyCode", AllOr(Currency)), ValDate)
+            ' The funds priced on the date, at the pricing state asked (CloseFlag, "%%" any) and of the kind asked (the
+            ' fund's UTFlag: 1 unit trust funds, 0 the others, "%%" any).
+            Dim result As DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable = WideFrom("BoAAAUPricingTrn", New DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable, "qValDate", ValDate.Date, "qCurrencyCode", AllOr(Currency), "CloseFlag", AllOr(CloseFlagList))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If AllOr(UTFlag) IsNot Nothing AndAlso Desc("UTFlag", "aaAAAFundSdf", "qFundCode", Text(row("qFundCode"))) <> UTFlag.Trim() Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return WithFundNameAndLastDate(result, ValDate)
         End Function
 
         Public Function GetUnitPricingInputTrnByDate(ByVal ValDate As Date) As DsProGenUp.BoAAAUPricingInputTrnDataTable Implements IUnitPricingService.GetUnitPricingInputTrnByDate
