@@ -543,7 +543,7 @@ Public Class ScreensOfPiece7Tests
     ' SBL > Recall | Return Transaction: the security look-up lists the securities approved for lending;
     ' one picked lists its lent parcels with their lending agency and the units left; a recall unit
     ' that differs from the quantities keyed in the grid is refused; matching ones, confirmed, are sent
-    ' and the screen starts again.
+    ' and the screen starts again; picked again, each parcel shows the units its recall left.
     <Fact>
     Public Sub RecallListsTheParcelsOfASecurityAndChecksTheTotal()
         SignIn()
@@ -556,7 +556,7 @@ Public Class ScreensOfPiece7Tests
         AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-4", "qFundCode", "FUND03", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-2000")
         Dim _uc As New ObreRo.UcRSBLRecallTransaction
         Dim parcels As List(Of String) = Nothing, units As List(Of String) = Nothing, refused As String() = Nothing, cleared As Boolean = False
-        Dim securities As List(Of String) = Nothing, agencies As List(Of String) = Nothing
+        Dim securities As List(Of String) = Nothing, agencies As List(Of String) = Nothing, unitsLeft As List(Of String) = Nothing
         OpenTab(_uc, "Recall | Return Transaction", Sub()
                                                         Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTran")
                                                         Dim sec = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbSecCode")
@@ -577,6 +577,9 @@ Public Class ScreensOfPiece7Tests
                                                         Answers.Enqueue(DialogResult.Yes)
                                                         Press(_uc, "BtnSave")
                                                         cleared = grid.DataSource Is Nothing
+                                                        PickFromList(_uc, "CmbSecCode", stock, DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
+                                                        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sec, {EventArgs.Empty})
+                                                        unitsLeft = ListedIn(grid, "UnitFaceValue")
                                                     End Sub)
         Assert.Equal({stock & "P1", stock & "P2"}, parcels)
         Assert.Equal({10000.0, 5000.0}, units.Select(Function(u) CDbl(u)).ToArray())
@@ -586,5 +589,6 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal({"Total Recall Quantity doesn't Match with the Grid"}, refused)
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_SaveSuccessfully, Messages)
         Assert.True(cleared)
+        Assert.Equal({7000.0, 4000.0}, unitsLeft.Select(Function(u) CDbl(u)).ToArray())
     End Sub
 End Class

@@ -41,8 +41,9 @@ Public Class ServerOperationsATests
         Assert.Contains(kept, after)
     End Sub
 
-    ' SBL > Billing Transaction, Generate: the agent's pending billing is generated on the accounting date
-    ' (no longer pending) and the enquiry then lists it as billed.
+    ' SBL > Billing Transaction, Generate: the agent's pending billing is not listed for a later month,
+    ' whose Generate leaves it pending; generated on its own month's accounting date it is no longer
+    ' pending, and the enquiry then lists it as billed.
     <Fact>
     Public Sub GeneratedSblBillingIsListedAsBilled()
         SignIn()
@@ -52,11 +53,18 @@ Public Class ServerOperationsATests
                                "SettCurrency", "MYR", "CurrExchgRate", 1D, "CshRollOverFlag", "0")
         Dim _uc As New UcRSBLBillingEvents
         Dim pending As List(Of String) = Nothing, pendingAfter As List(Of String) = Nothing
-        Dim billed As List(Of String) = Nothing, status As List(Of String) = Nothing
+        Dim billed As List(Of String) = Nothing, status As List(Of String) = Nothing, december As List(Of String) = Nothing
         OpenTab(_uc, "Billing Transaction Event",
                 Sub()
                     Dim grid As GridControl = Find(Of GridControl)(_uc, "gcBillingTran")
                     Dim agency As DevExpress.XtraEditors.LookUpEdit = Find(Of DevExpress.XtraEditors.LookUpEdit)(_uc, "cmbAgency")
+                    Find(Of DevExpress.XtraEditors.ComboBoxEdit)(_uc, "CmbMode").SelectedIndex = 1
+                    Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpAccDate").DateTime = New Date(2026, 12, 31)
+                    agency.EditValue = agent
+                    Press(_uc, "BtnSearch")
+                    december = ListedIn(grid, "qMasterID")
+                    Answers.Enqueue(DialogResult.OK)
+                    Press(_uc, "btnSave")
                     Find(Of DevExpress.XtraEditors.ComboBoxEdit)(_uc, "CmbMode").SelectedIndex = 1
                     Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpAccDate").DateTime = New Date(2026, 11, 30)
                     agency.EditValue = agent
@@ -74,6 +82,7 @@ Public Class ServerOperationsATests
                     Press(_uc, "BtnSearch")
                     pendingAfter = ListedIn(grid, "qMasterID")
                 End Sub)
+        Assert.Empty(december)
         Assert.Equal({agent & "M"}, pending.ToArray())
         Assert.Empty(pendingAfter)
         Assert.Equal({agent & "M"}, billed.ToArray())
