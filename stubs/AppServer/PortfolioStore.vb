@@ -38,9 +38,10 @@ Public Module PortfolioStore
         Return rows.Rows.Cast(Of DataRow).Where(Function(r) IsNumeric(r(column))).Sum(Function(r) CDec(r(column)))
     End Function
 
-    ''' <summary>The fund's latest NAV (BoAAANavTwrrHst, 0 when it has none).</summary>
-    Public Function LatestNav(ByVal fundCode As String) As Double
-        Return Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
+    ''' <summary>The fund's latest NAV (BoAAANavTwrrHst, 0 when it has none), on or before the date where one is given.</summary>
+    Public Function LatestNav(ByVal fundCode As String, Optional ByVal onDate As Date? = Nothing) As Double
+        Return Table("BoAAANavTwrrHst").Select().Where(Function(r) Same(r("qFundCode"), fundCode) AndAlso (Not onDate.HasValue OrElse InRange(r, "ValueDate", Date.MinValue, onDate.Value))) _
+            .OrderByDescending(Function(r) r("ValueDate")).Select(Function(r) Num(r("NAV"))).FirstOrDefault()
     End Function
 
     ''' <summary>

@@ -6,7 +6,7 @@ Namespace RS_SDFCommon
             Inherits FendarenDataTable(Of aaAAASectorInternalSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAASectorInternalSdf", "qIntSector", GetType(String), "FundP", GetType(String), "Holding", GetType(Decimal), "SectorName", GetType(String), "TTrade", GetType(String), "Weight", GetType(Decimal))
+                MyBase.New("aaAAASectorInternalSdf", "qIntSector", GetType(String), "SectorName", GetType(String), "TTrade", GetType(String))
             End Sub
 
             Public Function NewaaAAASectorInternalSdfRow() As aaAAASectorInternalSdfRow

@@ -6,7 +6,7 @@ Namespace RS_SDFCommon
             Inherits FendarenDataTable(Of aaAAASectorKLSESdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAASectorKLSESdf", "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "qKLSESector", GetType(String), "SectorName", GetType(String), "FundP", GetType(String), "Holding", GetType(Decimal), "TTrade", GetType(String), "Weight", GetType(Decimal))
+                MyBase.New("aaAAASectorKLSESdf", "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "qKLSESector", GetType(String), "SectorName", GetType(String), "TTrade", GetType(String))
             End Sub
 
             Public Function NewaaAAASectorKLSESdfRow() As aaAAASectorKLSESdfRow

@@ -150,11 +150,19 @@ Namespace Services
         End Function
 
         Public Function GetAvgCostSCByAllFundDateStock(ByVal GetBoBizDate As Date, ByVal Stock As String) As Double Implements IRadarStockService.GetAvgCostSCByAllFundDateStock
-            Return 0
+            ' The average cost of every fund's holdings of the stock on the date.
+            Return AvgCostSC(HoldingsOn(GetBoBizDate, "qStockCode", Stock))
         End Function
 
         Public Function GetAvgCostSCByDateFundStock(ByVal GetBoBizDate As Date, ByVal qFundCode As String, ByVal StockCode As String) As Double Implements IRadarStockService.GetAvgCostSCByDateFundStock
-            Return 0
+            ' The average cost of the fund's holdings of the stock on the date.
+            Return AvgCostSC(HoldingsOn(GetBoBizDate, "qFundCode", qFundCode, "qStockCode", StockCode))
+        End Function
+
+        ' The holdings' cost in the stock's currency over their units (0 where none are held).
+        Private Shared Function AvgCostSC(ByVal holdings As DataRow()) As Double
+            Dim units As Double = holdings.Sum(Function(r) Num(r("UnitFaceValue")))
+            Return If(units = 0, 0, holdings.Sum(Function(r) Num(r("CostSC"))) / units)
         End Function
 
         Public Function GetBloombergExport(ByVal Stock As String) As DsProEqtFo.BloombergOrderExportDataTable Implements IRadarStockService.GetBloombergExport
@@ -166,26 +174,34 @@ Namespace Services
         End Function
 
         Public Function GetCalBrokerageFee(ByVal BlockType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal CPCode As String, ByVal MarriedDeal As String, ByVal SpecRate As Decimal, ByVal Amount As Decimal, ByVal NetAmount As Decimal, ByVal Quantity As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalBrokerageFee
-            Return 0
+            ' The special rate sent (the order's MarriedBroRate, a percentage) on the amount, to the cent.
+            ' Plain stand-in without one: the broker's standard brokerage rate is not stored (the broker
+            ' exchange fee rows hold fee codes only), so the fee is 0.
+            Return Math.Round(Amount * SpecRate / 100D, 2, MidpointRounding.AwayFromZero)
         End Function
 
         Public Function GetCalClearingFee(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalClearingFee
+            ' Plain stand-in: the clearing fee's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalSalesTax(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalSalesTax
+            ' Plain stand-in: the sales tax's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalStampDutyFee(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal ERate As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalStampDutyFee
+            ' Plain stand-in: the stamp duty's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalTransactionLevy(ByVal BuySell As String, ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalTransactionLevy
+            ' Plain stand-in: the transaction levy's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalVATF(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalVATF
+            ' Plain stand-in: the tax on the exchange's fees (VATF) has no stored rate (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
@@ -731,7 +747,8 @@ Namespace Services
         End Function
 
         Public Function GetTotalNAVByFundGrpDate(ByVal BoBizDate As Date, ByVal FundGrpCode As String) As Double Implements IRadarStockService.GetTotalNAVByFundGrpDate
-            Return 0
+            ' The fund group's value on the date: the sum of its active funds' latest NAVs on or before it.
+            Return FundsOf("FG", FundGrpCode).Sum(Function(f) LatestNav(Text(f("qFundCode")), BoBizDate))
         End Function
 
         Public Function GetVetoMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal arg2 As Boolean) As DataTable Implements IRadarStockService.GetVetoMultiFund

@@ -202,7 +202,12 @@ Namespace Services
         End Function
 
         Public Function GetTaxRateByTaxCodeNDate(ByVal taxCode As String, ByVal taxDate As Date, ByVal qCountryID As String, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal trnCode As String = "") As Decimal Implements IUtilityService.GetTaxRateByTaxCodeNDate
-            Return 0D
+            ' The country's VAT rate in force on the date (aaAAAVATRateSdf's row of the latest effective
+            ' date up to it), as a fraction: the callers multiply the fee by it. The store keeps one rate a
+            ' country, whatever the tax code, fund or stock.
+            Dim rate As DataRow = Table("aaAAAVATRateSdf").Select().Where(Function(r) Same(r("Country"), qCountryID) AndAlso InRange(r, "EffectiveDate", Date.MinValue, taxDate)) _
+                .OrderByDescending(Function(r) CDate(ToType(r("EffectiveDate"), GetType(Date)))).FirstOrDefault()
+            Return If(rate Is Nothing, 0D, CDec(Num(rate("GSTRate"))) / 100D)
         End Function
 
         Public Function GetTaxFixAmtByTaxCodeNDate(ByVal taxCode As String, ByVal taxDate As Date, ByVal qCountryID As String, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal trnCode As String = "") As Decimal Implements IUtilityService.GetTaxFixAmtByTaxCodeNDate
