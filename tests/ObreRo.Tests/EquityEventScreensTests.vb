@@ -66,10 +66,10 @@ Public Class EquityEventScreensTests
         Assert.True(locked)
         Assert.Equal({"CTP6E01", "CTP6E02", "CTP6E02C"}, contra)
         Assert.Equal({"CTP6E02C"}, offered)
-        ' Stored: the sale tagged at the cost of the 3,000 units bought, the split purchase's fees shared 1,000 to 500.
+        ' Stored: the sale tagged at the cost of the 3,000 units bought (with their fees and the VAT at 8% on their brokerage), the split purchase's fees shared 1,000 to 500.
         Dim stored = Function(id As String) AppServer.Store.Table("BoAAAPositionTrn").Select().Single(Function(r) Convert.ToString(r("qEventTrxID")) = id)
         Assert.Equal(1, CInt(stored("CTS6E01")("ContraTrade")))
-        Assert.Equal(-9072.8D, CDec(stored("CTS6E01")("CostSC")))
+        Assert.Equal(-9074.24D, CDec(stored("CTS6E01")("CostSC")))
         Assert.Equal(1000D, CDec(stored("CTP6E02")("UnitFaceValue")))
         Assert.Equal(6D, CDec(stored("CTP6E02")("BrokerageFee")))
         Assert.Equal(500D, CDec(stored("CTP6E02C")("UnitFaceValue")))

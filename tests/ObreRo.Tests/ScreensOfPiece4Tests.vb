@@ -147,12 +147,15 @@ Public Class ScreensOfPiece4Tests
 
     ' EQUITY > Order: the broker columns are headed with the user's favourite brokers; by fund manager
     ' MANAGE01 the manager's funds are listed, and 2,000 units of 5347 at 13 keyed for FUND01 with
-    ' the first broker are saved as the fund's order.
+    ' the first broker are saved as the fund's order. With the sell-at-loss warning on, a sale at 11
+    ' is warned of (below the funds' average cost of 5347, 507,950 over 44,500 units: 11.41) and
+    ' not saved when the dealer answers No.
     <Fact>
     Public Sub OrderScreenHeadsItsBrokerColumnsWithTheUsersFavouriteBrokersAndSavesAManagersOrder()
         SignIn()
         Dim before As String() = AppServer.Store.Table("FoEqtPositionTrn").Select().Select(Function(r) Convert.ToString(r("qStkTrnID"))).ToArray()
-        Dim funds As List(Of String) = Nothing
+        Dim funds As List(Of String) = Nothing, sellWarnings As String() = Nothing
+        Dim sellAtLoss As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'RSWarningSellAtLoss'")(0)
         Dim screen As New UcRSOrderMultiFund
         OpenTab(screen, "Order", Sub()
                                      Dim grid As GridView = View(screen, "GridStockMain")
@@ -166,6 +169,18 @@ Public Class ScreensOfPiece4Tests
                                      Dim security As LookUpEdit = Find(Of LookUpEdit)(screen, "CmbSec")
                                      security.ShowPopup()
                                      security.ClosePopup()
+                                     Find(Of ComboBoxEdit)(screen, "CmbBuySell").SelectedIndex = 1
+                                     Find(Of TextEdit)(screen, "TxtPrice").Text = "11"
+                                     sellAtLoss("S_Value") = "True"
+                                     Try
+                                         Answers.Enqueue(DialogResult.No)
+                                         Press(screen, "BtnRsSave")
+                                     Finally
+                                         sellAtLoss("S_Value") = "False"
+                                     End Try
+                                     sellWarnings = Messages.ToArray()
+                                     Messages.Clear()
+                                     Find(Of ComboBoxEdit)(screen, "CmbBuySell").SelectedIndex = 0
                                      Find(Of TextEdit)(screen, "TxtPrice").Text = "13"
                                      grid.SetRowCellValue(FindRow(grid, "qFundCode", "FUND01"), "Broker1", 2000)
                                      Press(screen, "BtnRsSave")
@@ -177,10 +192,13 @@ Public Class ScreensOfPiece4Tests
             row.Table.Rows.Remove(row)
         Next
         Assert.Equal({"FUND01", "FUND02"}, funds)
+        Assert.Equal({"Selling price are lower then average cost price!" & vbNewLine & "Do you want to continue?"}, sellWarnings)
         Assert.Equal({Class_EN_US.Str_SuccessfullySaved_Order}, Messages.ToArray())
         Assert.Equal({"FUND01/5347/SP/2000/13/BRK01/MANAGE01"}, orders)
     End Sub
 
+    ' EQUITY > Order Fund View: fund group GRP01's portfolio value is its funds' latest NAVs
+    ' (FUND01 50,000,000 and FUND02 20,000,000), and each holding shows its share of it.
     <Fact>
     Public Sub EquityFundViewOpensForTheEquityProduct()
         SignIn()
@@ -189,6 +207,11 @@ Public Class ScreensOfPiece4Tests
         OpenTab(screen, "Equity-Fund View", Sub()
                                                 Assert.NotNull(Find(Of GridControl)(screen, "GridStock"))
                                                 Assert.True(Find(Of Control)(screen, "TabPaneOther").Visible)
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbFundGrpCode").SetMyValue("GRP01")
+                                                Assert.Equal("70,000,000.00", Find(Of LabelControl)(screen, "LblPortFolioValue").Text)
+                                                Dim grid As GridView = View(screen, "GridStock")
+                                                ' 95,000 of 1155 in 70,000,000
+                                                Assert.Equal(0.14, CDbl(grid.GetRowCellValue(FindRow(grid, "qStockCode", "1155"), "MVP")))
                                             End Sub)
         Assert.Empty(Messages)
     End Sub
@@ -519,6 +542,13 @@ Public Class ScreensOfPiece4Tests
                                                  Dim sale As Integer = FindRow(grid, "qFundCode", "FUND01")
                                                  Assert.Equal(-15000.0, CDbl(grid.GetRowCellValue(sale, "UnitFaceValue")))
                                                  Assert.Equal(-0.12, CDbl(grid.GetRowCellValue(sale, "MVP")))
+                                                 ' 5347: FUND02's sale of 5,000 is costed at the fund's average cost of the day
+                                                 ' before, its holdings' 440,450 over 39,500 units.
+                                                 Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("5347")
+                                                 grid = View(screen, "GridFund")
+                                                 Dim fundSale As Integer = FindRow(grid, "UnitFaceValue", -5000.0)
+                                                 Assert.Equal(11.1506D, CDec(grid.GetRowCellValue(fundSale, "AvgCost")))
+                                                 Assert.Equal(-55753.16D, CDec(grid.GetRowCellValue(fundSale, "CostSC")))
                                              End Sub)
         Assert.Empty(Messages)
     End Sub

@@ -135,7 +135,8 @@ Public Class ServerOperationsCTests
     End Sub
 
     ' EQUITY > Order (multi fund) > Pool Order > Withdrawal: a full withdrawal of a fund sells all its
-    ' holdings, and the pool's order summary lists the sells.
+    ' holdings, and the pool's order summary lists the sells; withdrawn again, the fund's orders are
+    ' replaced once the overwrite is confirmed, not doubled.
     <Fact>
     Public Sub FullWithdrawalOfAFundListsItsHoldingsSoldInThePoolOrders()
         SignIn()
@@ -150,6 +151,8 @@ Public Class ServerOperationsCTests
                                              Sub(withdrawal)
                                                  Find(Of FendarenControls.FendarenLookUpEdit)(withdrawal, "CmbFundCode").SetMyValue(fund)
                                                  Press(withdrawal, "BtnWithdraw")
+                                                 Answers.Enqueue(DialogResult.Yes)
+                                                 Press(withdrawal, "BtnWithdraw")
                                              End Sub)
                                          Press(pool, "BtnWithdrawal")
                                          summary = CType(Find(Of GridControl)(pool, "GridOrderSummary").DataSource, DataTable).Copy()
@@ -158,19 +161,20 @@ Public Class ServerOperationsCTests
                                  Find(Of ComboBoxEdit)(uc, "CmbTradingMode").SelectedIndex = 2
                                  Press(uc, "BtnStrategy")
                              End Sub)
-        Assert.Contains("Withdrawal Order(s) Generated.", Messages)
+        Assert.Equal({"Withdrawal Order(s) Generated.", "Withdrawal Orders for Fund: " & fund & " has been generated, do you want to overwrite it?" & vbCrLf & "This will reset all allocation details.", "Withdrawal Order(s) Generated."}, Messages.ToArray())
         Dim sold As DataRow = summary.Select("qStockCode = '" & stock & "'").Single()
         Assert.Equal("Sell", CStr(sold("TranType")))
         Assert.Equal(1000D, CDec(sold("OrderQty")))
         Assert.Equal(2500D, CDec(sold("GrossProceed")))
     End Sub
 
-    ' CASH > Capital Transaction: an injection's sales charge is its amount at the charge rate.
+    ' CASH > Capital Transaction: an injection's sales charge is its amount at the charge rate, and
+    ' its tax the charge at the fund's country's VAT rate of the day (8%).
     <Fact>
     Public Sub CapitalInjectionShowsItsSalesChargeAtTheRate()
         SignIn()
         Dim uc As New ObreRo.UcRPCashCapitalTrn
-        Dim charge As Object = Nothing
+        Dim charge As Object = Nothing, tax As Object = Nothing
         OpenTab(uc, "Capital Transaction", Sub()
                                                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
                                                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCurrencyCode").SetMyValue("CAP*MYR")
@@ -178,8 +182,10 @@ Public Class ServerOperationsCTests
                                                Find(Of CalcEdit)(uc, "txtSalesChargeRate").EditValue = 0.05
                                                Find(Of TextEdit)(uc, "txtTrAmount").Text = "10000"
                                                charge = Find(Of TextEdit)(uc, "txtSalesCharge").EditValue
+                                               tax = Find(Of CalcEdit)(uc, "txtSalesChargeTax").EditValue
                                            End Sub)
         Assert.Equal(500D, CDec(charge))
+        Assert.Equal(40D, CDec(tax))
     End Sub
 
     ' AGENCY > Agent's Covenant > details: an agent removed from the covenant is gone from its agents.

@@ -7,8 +7,10 @@ Public Class StoppedJobsATests
 
     ' EQUITY > Stock Allocation: the order group picked from the stock's order list is loaded with
     ' its funds; the broker keyed in is taken for every fund (each has it on the stock's exchange),
-    ' and the allocation of the units done is saved to the orders. FUND02's 8,000 units (68,000)
-    ' pass its equity limit of 50,000: saved on Yes at the breach, with the limit it breaches.
+    ' and the allocation of the units done is saved to the orders, with the brokerage at the orders'
+    ' special rate of 0.2% and its VAT at the broker's country's 8% (FUND01: 25,500, brokerage 51.00,
+    ' VAT 4.08, paid 25,555.08). FUND02's 8,000 units (68,000) pass its equity limit of 50,000: saved
+    ' on Yes at the breach, with the limit it breaches.
     <Fact>
     Public Sub StockAllocationTakesTheBrokerForEveryFundAndSavesTheAllocation()
         SignIn()
@@ -18,7 +20,7 @@ Public Class StoppedJobsATests
         AppServer.Store.Insert("aaEqtSecurityPdf", "qStockCode", stock, "qEqtLink", stock, "Exchange", "KLSE")
         For Each order In {New With {.Fund = "FUND01", .Qty = "3000"}, New With {.Fund = "FUND02", .Qty = "8000"}}
             AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", group & order.Fund, "qOrderID", "ORD" & stock & order.Fund, "qInstructionID", "N/A", "OrderGrpID", group, "qTrnCode", "SP", "qManagerCode", "MGR01", "qFundCode", order.Fund, "qStockCode", stock,
-                                   "SettCurrency", "MYR", "TradeDate", New Date(2026, 12, 10), "SettleDate", New Date(2026, 12, 14), "ValueDate", New Date(2026, 12, 14), "CustodianCode", "CUST01", "qCPCode", "BRK02", "MarriedDeal", "N", "MarriedBroRate", "0", "ExchgRateSF", "1", "OrderQty", order.Qty, "OrderPrice", "8.5", "OrderMV", CDbl(order.Qty) * 8.5, "OrderCost", CDbl(order.Qty) * 8.5,
+                                   "SettCurrency", "MYR", "TradeDate", New Date(2026, 12, 10), "SettleDate", New Date(2026, 12, 14), "ValueDate", New Date(2026, 12, 14), "CustodianCode", "CUST01", "qCPCode", "BRK02", "MarriedDeal", "N", "MarriedBroRate", "0.2", "ExchgRateSF", "1", "OrderQty", order.Qty, "OrderPrice", "8.5", "OrderMV", CDbl(order.Qty) * 8.5, "OrderCost", CDbl(order.Qty) * 8.5,
                                    "AlloQty", "0", "AlloPrice", "0", "OtherFee", "0", "Uploaded", "A", "OmgeoFlag", "M", "ErrDesc", "", "Remark", "Allocation test", "Inactive", "0")
         Next
         Dim uc As New ObreRo.UcRSAllocation
@@ -46,6 +48,7 @@ Public Class StoppedJobsATests
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_AllocationCompletedSuccessfully, Messages)
         Dim saved As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = '" & group & "'", "qFundCode")
         Dim allocated As Double() = saved.Select(Function(r) CDbl(r("AlloQty"))).ToArray()
+        Dim fees As String() = saved.Select(Function(r) String.Join("/", CDec(r("BrokerageFee")), CDec(r("VAT")), CDec(r("NetProceed")))).ToArray()
         Dim brokers As String() = saved.Select(Function(r) CStr(r("qCPCode"))).ToArray()
         Dim breaches As DataRow() = AppServer.Store.Table("_FoAAABreachDetailTrn").Select("qStockCode = '" & stock & "'")
         Dim breached As String() = breaches.Select(Function(r) String.Join("/", r("qFundCode"), r("LimitType"), CDec(r("RuleMax")).ToString("0"), CDec(r("OrderUsed")).ToString("0"))).ToArray()
@@ -54,6 +57,7 @@ Public Class StoppedJobsATests
             row.Table.Rows.Remove(row)
         Next
         Assert.Equal({3000.0, 8000.0}, allocated)
+        Assert.Equal({"51/4.08/-25555.08", "136/10.88/-68146.88"}, fees)
         Assert.All(brokers, Sub(b) Assert.Equal("BRK02", b))
         Assert.Equal({"FUND02/EQUITY/50000/68000"}, breached)
     End Sub

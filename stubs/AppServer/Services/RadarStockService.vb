@@ -13,11 +13,13 @@ Namespace Services
         End Sub
 
         Public Function CheckExistStrategyOrder() As Boolean Implements IRadarStockService.CheckExistStrategyOrder
-            Return False
+            ' Whether orders generated for the strategies (all but the withdrawal orders) are stored.
+            Return PoolOrders(Function(order) Not Same(order("Withdrawal"), True)).Length > 0
         End Function
 
         Public Function CheckExistWithdrawalOrder(ByVal FundCode As String) As Boolean Implements IRadarStockService.CheckExistWithdrawalOrder
-            Return False
+            ' Whether the fund's withdrawal orders are stored.
+            Return PoolOrders(Function(order) Same(order("Withdrawal"), True) AndAlso Same(order("qFundCode"), FundCode)).Length > 0
         End Function
 
         Public Function CheckPendingPoolAllocationCount() As Integer Implements IRadarStockService.CheckPendingPoolAllocationCount
@@ -109,14 +111,19 @@ Namespace Services
             SumPoolOrders(stockCode)
         End Sub
 
+        ''' <summary>The stored pool orders the condition picks (none before the first order is added).</summary>
+        Private Shared Function PoolOrders(ByVal picked As Func(Of DataRow, Boolean)) As DataRow()
+            Dim orders As DataTable = Table("RTCOrderList")
+            If Not orders.Columns.Contains("Withdrawal") Then Return New DataRow() {}
+            Return orders.Select().Where(picked).ToArray()
+        End Function
+
         ''' <summary>Removes the pool orders the condition picks and sums their stocks' orders again.</summary>
         Private Shared Sub DeletePoolOrders(ByVal picked As Func(Of DataRow, Boolean))
-            Dim orders As DataTable = Table("RTCOrderList")
-            If Not orders.Columns.Contains("Withdrawal") Then Return
-            Dim removed As DataRow() = orders.Select().Where(picked).ToArray()
+            Dim removed As DataRow() = PoolOrders(picked)
             Dim stocks As String() = removed.Select(Function(r) Text(r("qStockCode"))).Distinct().ToArray()
             For Each order As DataRow In removed
-                orders.Rows.Remove(order)
+                order.Table.Rows.Remove(order)
             Next
             For Each stockCode As String In stocks
                 SumPoolOrders(stockCode)
@@ -819,6 +826,20 @@ Namespace Services
         End Sub
 
         Public Function GenerateStrategyOrder() As Boolean Implements IRadarStockService.GenerateStrategyOrder
+            ' Each active fund that follows a strategy is brought to the strategy's weights: for each
+            ' stock of the strategy, the whole units its weight of the fund's latest NAV buys at the
+            ' stock's last price, less the fund's holding (a sale where it holds more); a stock with no
+            ' price is left out.
+            For Each fund As DataRow In FundsOf("S", "")
+                Dim fundCode As String = Text(fund("qFundCode"))
+                Dim nav As Double = LatestNav(fundCode)
+                For Each weight As DataRow In Table("aaAAAStrategyStockSdf").Select().Where(Function(r) Same(r("qStrategyCode"), fund("qStrategyCode")))
+                    Dim stockCode As String = Text(weight("qStockCode"))
+                    Dim price As Double = GetSingleStockPriceSingleFund(stockCode, fundCode)
+                    If price = 0 Then Continue For
+                    AddPoolOrder(fundCode, stockCode, Math.Truncate(nav * Num(weight("StrategyPercentage")) / 100 / price) - GetPoolRTCCurrentHolding(fundCode, stockCode), price, False)
+                Next
+            Next
             Return True
         End Function
 
