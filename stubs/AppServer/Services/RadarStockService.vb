@@ -13,11 +13,13 @@ Namespace Services
         End Sub
 
         Public Function CheckExistStrategyOrder() As Boolean Implements IRadarStockService.CheckExistStrategyOrder
-            Return False
+            ' Whether orders generated for the strategies (all but the withdrawal orders) are stored.
+            Return PoolOrders(Function(order) Not Same(order("Withdrawal"), True)).Length > 0
         End Function
 
         Public Function CheckExistWithdrawalOrder(ByVal FundCode As String) As Boolean Implements IRadarStockService.CheckExistWithdrawalOrder
-            Return False
+            ' Whether the fund's withdrawal orders are stored.
+            Return PoolOrders(Function(order) Same(order("Withdrawal"), True) AndAlso Same(order("qFundCode"), FundCode)).Length > 0
         End Function
 
         Public Function CheckPendingPoolAllocationCount() As Integer Implements IRadarStockService.CheckPendingPoolAllocationCount
@@ -110,14 +112,19 @@ Namespace Services
             SumPoolOrders(stockCode)
         End Sub
 
+        ''' <summary>The stored pool orders the condition picks (none before the first order is added).</summary>
+        Private Shared Function PoolOrders(ByVal picked As Func(Of DataRow, Boolean)) As DataRow()
+            Dim orders As DataTable = Table("RTCOrderList")
+            If Not orders.Columns.Contains("Withdrawal") Then Return New DataRow() {}
+            Return orders.Select().Where(picked).ToArray()
+        End Function
+
         ''' <summary>Removes the pool orders the condition picks and sums their stocks' orders again.</summary>
         Private Shared Sub DeletePoolOrders(ByVal picked As Func(Of DataRow, Boolean))
-            Dim orders As DataTable = Table("RTCOrderList")
-            If Not orders.Columns.Contains("Withdrawal") Then Return
-            Dim removed As DataRow() = orders.Select().Where(picked).ToArray()
+            Dim removed As DataRow() = PoolOrders(picked)
             Dim stocks As String() = removed.Select(Function(r) Text(r("qStockCode"))).Distinct().ToArray()
             For Each order As DataRow In removed
-                orders.Rows.Remove(order)
+                order.Table.Rows.Remove(order)
             Next
             For Each stockCode As String In stocks
                 SumPoolOrders(stockCode)
@@ -151,11 +158,19 @@ Namespace Services
         End Function
 
         Public Function GetAvgCostSCByAllFundDateStock(ByVal GetBoBizDate As Date, ByVal Stock As String) As Double Implements IRadarStockService.GetAvgCostSCByAllFundDateStock
-            Return 0
+            ' The average cost of every fund's holdings of the stock on the date.
+            Return AvgCostSC(HoldingsOn(GetBoBizDate, "qStockCode", Stock))
         End Function
 
         Public Function GetAvgCostSCByDateFundStock(ByVal GetBoBizDate As Date, ByVal qFundCode As String, ByVal StockCode As String) As Double Implements IRadarStockService.GetAvgCostSCByDateFundStock
-            Return 0
+            ' The average cost of the fund's holdings of the stock on the date.
+            Return AvgCostSC(HoldingsOn(GetBoBizDate, "qFundCode", qFundCode, "qStockCode", StockCode))
+        End Function
+
+        ' The holdings' cost in the stock's currency over their units (0 where none are held).
+        Private Shared Function AvgCostSC(ByVal holdings As DataRow()) As Double
+            Dim units As Double = holdings.Sum(Function(r) Num(r("UnitFaceValue")))
+            Return If(units = 0, 0, holdings.Sum(Function(r) Num(r("CostSC"))) / units)
         End Function
 
         Public Function GetBloombergExport(ByVal Stock As String) As DsProEqtFo.BloombergOrderExportDataTable Implements IRadarStockService.GetBloombergExport
@@ -167,26 +182,34 @@ Namespace Services
         End Function
 
         Public Function GetCalBrokerageFee(ByVal BlockType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal CPCode As String, ByVal MarriedDeal As String, ByVal SpecRate As Decimal, ByVal Amount As Decimal, ByVal NetAmount As Decimal, ByVal Quantity As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalBrokerageFee
-            Return 0
+            ' The special rate sent (the order's MarriedBroRate, a percentage) on the amount, to the cent.
+            ' Plain stand-in without one: the broker's standard brokerage rate is not stored (the broker
+            ' exchange fee rows hold fee codes only), so the fee is 0.
+            Return Math.Round(Amount * SpecRate / 100D, 2, MidpointRounding.AwayFromZero)
         End Function
 
         Public Function GetCalClearingFee(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalClearingFee
+            ' Plain stand-in: the clearing fee's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalSalesTax(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalSalesTax
+            ' Plain stand-in: the sales tax's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalStampDutyFee(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal ERate As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalStampDutyFee
+            ' Plain stand-in: the stamp duty's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalTransactionLevy(ByVal BuySell As String, ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalTransactionLevy
+            ' Plain stand-in: the transaction levy's rate is not stored (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
         Public Function GetCalVATF(ByVal IsBlock As String, ByVal qCPCode As String, ByVal qStockCode As String, ByVal AlloPrice As Decimal, ByVal AlloPrice2 As Decimal, ByVal SettCurrency As String) As Decimal Implements IRadarStockService.GetCalVATF
+            ' Plain stand-in: the tax on the exchange's fees (VATF) has no stored rate (the broker exchange fee rows hold fee codes only).
             Return 0
         End Function
 
@@ -754,7 +777,8 @@ Namespace Services
         End Function
 
         Public Function GetTotalNAVByFundGrpDate(ByVal BoBizDate As Date, ByVal FundGrpCode As String) As Double Implements IRadarStockService.GetTotalNAVByFundGrpDate
-            Return 0
+            ' The fund group's value on the date: the sum of its active funds' latest NAVs on or before it.
+            Return FundsOf("FG", FundGrpCode).Sum(Function(f) LatestNav(Text(f("qFundCode")), BoBizDate))
         End Function
 
         Public Function GetVetoMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal arg2 As Boolean) As DataTable Implements IRadarStockService.GetVetoMultiFund
@@ -825,6 +849,20 @@ Namespace Services
         End Sub
 
         Public Function GenerateStrategyOrder() As Boolean Implements IRadarStockService.GenerateStrategyOrder
+            ' Each active fund that follows a strategy is brought to the strategy's weights: for each
+            ' stock of the strategy, the whole units its weight of the fund's latest NAV buys at the
+            ' stock's last price, less the fund's holding (a sale where it holds more); a stock with no
+            ' price is left out.
+            For Each fund As DataRow In FundsOf("S", "")
+                Dim fundCode As String = Text(fund("qFundCode"))
+                Dim nav As Double = LatestNav(fundCode)
+                For Each weight As DataRow In Table("aaAAAStrategyStockSdf").Select().Where(Function(r) Same(r("qStrategyCode"), fund("qStrategyCode")))
+                    Dim stockCode As String = Text(weight("qStockCode"))
+                    Dim price As Double = GetSingleStockPriceSingleFund(stockCode, fundCode)
+                    If price = 0 Then Continue For
+                    AddPoolOrder(fundCode, stockCode, Math.Truncate(nav * Num(weight("StrategyPercentage")) / 100 / price) - GetPoolRTCCurrentHolding(fundCode, stockCode), price, False)
+                Next
+            Next
             Return True
         End Function
 
