@@ -41,6 +41,28 @@ Public Module Calendar
         End Select
     End Function
 
+    ''' <summary>
+    ''' The years from one date to another on the day-count basis the screens number as Excel does
+    ''' (0 US 30/360, 1 actual/actual, 2 actual/360, 3 actual/365, 4 European 30/360): on actual/actual
+    ''' the days over 366 where the span holds a 29 February (or lies in one leap year), else 365,
+    ''' and over the average year of the years it touches where it runs past a year.
+    ''' </summary>
+    Public Function YearFraction(ByVal fromDate As Date, ByVal toDate As Date, ByVal basis As Integer) As Double
+        Dim days As Double = (toDate.Date - fromDate.Date).TotalDays
+        Select Case basis
+            Case 0, 4 : Return Services.RadarBondService.DayCount(fromDate.Date, toDate.Date, basis) / 360
+            Case 2 : Return days / 360
+            Case 3 : Return days / 365
+        End Select
+        Dim years As IEnumerable(Of Integer) = Enumerable.Range(fromDate.Year, Math.Max(1, toDate.Year - fromDate.Year + 1))
+        If toDate.Date <= fromDate.Date.AddYears(1) Then
+            Dim leap As Boolean = (fromDate.Year = toDate.Year AndAlso Date.IsLeapYear(fromDate.Year)) OrElse
+                years.Any(Function(y) Date.IsLeapYear(y) AndAlso New Date(y, 2, 29) >= fromDate.Date AndAlso New Date(y, 2, 29) <= toDate.Date)
+            Return days / If(leap, 366, 365)
+        End If
+        Return days / years.Average(Function(y) If(Date.IsLeapYear(y), 366.0, 365.0))
+    End Function
+
     Private Function IsWeekend(ByVal day As Date) As Boolean
         Return day.DayOfWeek = DayOfWeek.Saturday OrElse day.DayOfWeek = DayOfWeek.Sunday
     End Function

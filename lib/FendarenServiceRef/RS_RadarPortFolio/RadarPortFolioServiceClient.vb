@@ -332,7 +332,7 @@ Namespace RS_RadarPortFolio
             Channel.IRSFixing(DtOri, FixDate, AutoSettle, IntInAdv)
         End Sub
 
-        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Integer, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Integer) As Double Implements IRadarPortFolioService.IRSInterest
+        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double Implements IRadarPortFolioService.IRSInterest
             Return Channel.IRSInterest(qMasterID, UnitFaceValue, calcFloatRate, FixedRate, NCD, LCD, NCD2, PurchaseDate, MaturityDate, DayCountBasis, Frequency, CSwapCurr, arg12, MinValue, calcFloatRate2)
         End Function
 

@@ -274,13 +274,14 @@ Namespace Services
         Public Sub RecreateFWDEvent(ByVal GroupID As String, ByVal MasterID As String, ByVal TransType As String, ByVal FundCode As String, ByVal dtTradeDate As Date, ByVal SpotDate As Date, ByVal MatDate As Date, ByVal AccDate As Date, ByVal FXDate As Date, ByVal KindfFX As Double, ByVal FwdPtBnk As Double, ByVal FIID As String, ByVal FwdPt As Decimal, ByVal FwdPtClient As Decimal, ByVal FwdPointBnk As Decimal, ByVal DealRate As Decimal, ByVal dbpurchasecost As Decimal, ByVal SettleBnkAmt As Double, ByVal WSProfit As Double, ByVal SettleCurr As String, ByVal StockCode As String, ByVal p21 As String, ByVal Remarks As String, ByVal DateTime As Date, ByVal KeyInBy As String, ByVal ParcelID As String, ByVal p26 As Boolean, ByVal AutoSettle As String, ByVal p28 As Boolean, ByVal HedgeTagKey As String, ByVal MasterBuyID As String, ByVal ValCode As String, ByVal OpenRefNo As String, ByVal PurchaseDate As Date, ByVal RefNo As String, ByVal RefRateClose As Decimal, ByVal DeliverFX As Integer) Implements IProcessingService.RecreateFWDEvent
             ' The forward deal (TransType WO opens, WC closes the holding MasterBuyID) held as its own row among the holdings
             ' (MasterID; a new one when none), as the deal listings read it, with its event (GroupID; a new one when none).
+            ' Edit reads the hedge tag key back as qEvtDeclareID and the deliverable FX flag as CrossTrade.
             Dim sGroupID As String = If(String.IsNullOrEmpty(GroupID), NextNo("FWG"), GroupID)
             Dim sMasterID As String = If(String.IsNullOrEmpty(MasterID), NextNo("FWD"), MasterID)
             Dim deal As Object() = {"qMasterID", sMasterID, "ParcelID", ParcelID, "qFundCode", FundCode, "qStockCode", StockCode, "qProductType", "FWD", "qTrnCode", TransType, "qCPCode", FIID,
                                     "TradeDate", dtTradeDate, "AccDate", AccDate, "PurchaseDate", PurchaseDate, "MaturityDate", MatDate, "PayDate", SpotDate, "UnitFaceValue", KindfFX, "TranPrice", DealRate,
                                     "fRefPrice", dbpurchasecost, "fTranRefPrice", RefRateClose, "WSPrice", FwdPt, "WSProfit", WSProfit, "WSSettledValue", SettleBnkAmt, "SettCurrency", SettleCurr,
                                     "ContractNote", RefNo, "ValCode", ValCode, "MasterBuyID", If(TransType = "WO" AndAlso String.IsNullOrEmpty(MasterBuyID), sMasterID, MasterBuyID), "vaHedgeTagKey", HedgeTagKey,
-                                    "Remarks", Remarks, "KeyInBy", KeyInBy, "KeyInDate", DateTime}
+                                    "qEvtDeclareID", HedgeTagKey, "CrossTrade", DeliverFX, "Remarks", Remarks, "KeyInBy", KeyInBy, "KeyInDate", DateTime}
             Upsert("BoAAAPositionMstHst", 1, deal.Concat(New Object() {"qEventTrxID", sGroupID}).ToArray())
             Upsert("BoAAAPositionTrn", 1, New Object() {"qEventTrxID", sGroupID}.Concat(deal).ToArray())
         End Sub

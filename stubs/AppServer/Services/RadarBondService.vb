@@ -175,7 +175,7 @@ Namespace Services
         End Function
 
         ''' <summary>The days between two dates: 30/360 (US on basis 0, European on 4), else actual.</summary>
-        Private Shared Function DayCount(ByVal fromDate As Date, ByVal toDate As Date, ByVal basis As Integer) As Double
+        Friend Shared Function DayCount(ByVal fromDate As Date, ByVal toDate As Date, ByVal basis As Integer) As Double
             If basis <> 0 AndAlso basis <> 4 Then Return (toDate - fromDate).TotalDays
             Dim day1 As Integer = fromDate.Day, day2 As Integer = toDate.Day
             If basis = 0 Then

@@ -53,8 +53,11 @@ Namespace Services
             Return Filtered(New dsProRskPa.aaAAAAnalyticDataSdfDataTable)
         End Function
 
+        ''' <summary>The interest on the principal at the yield (a fraction, as the screens' percent editors hold
+        ''' it) from the start settlement date to maturity, on the day-count basis (Calendar.YearFraction),
+        ''' rounded as the currency is.</summary>
         Public Function GetAccrInterest(ByVal StartSettleDate As Date, ByVal MaturityDate As Date, ByVal PrincipalAmt As Double, ByVal Yield As Double, ByVal ExcelBasis As Integer, ByVal BaseCurr As String) As Double Implements IRadarDerivativeService.GetAccrInterest
-            Return 0
+            Return New UtilityService().CurrencyRound(CDec(PrincipalAmt * Yield * YearFraction(StartSettleDate, MaturityDate, ExcelBasis)), BaseCurr)
         End Function
 
         Public Function GetBondAnalyticsData(ByVal FundCode As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String) As dsProRskPa.spBondAnalyticsDataTable Implements IRadarDerivativeService.GetBondAnalyticsData

@@ -305,7 +305,15 @@ Namespace Services
         End Function
 
         Public Function GetIRSTrnListing(ByVal FundCode As String, ByVal IRSType As String, ByVal TradeDate As Date, ByVal TradeDate2 As Date, ByVal TrnCode As String, ByVal arg5 As Boolean, ByVal arg6 As String) As DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable Implements IRadarPortFolioService.GetIRSTrnListing
-            Return ListRows(New DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable, "qFundCode", KeyOrAll(FundCode), "qTrnCode", KeyOrAll(TrnCode))
+            ' The fund's deals (every fund for "%%") whose stock code starts as the type asks ("IRS%"), traded in the
+            ' dates given, under one of the transaction codes listed ("IO|II|IC"), that are not reversed.
+            Dim codes As String() = If(TrnCode, "").Split("|"c)
+            Dim result As DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable = ListRows(New DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable, "qFundCode", KeyOrAll(FundCode))
+            For Each row As DataRow In result.Select()
+                If Reversed(row) OrElse Not codes.Any(Function(c) Same(row("qTrnCode"), c)) OrElse Not If(Text(row("qStockCode")), "").StartsWith(If(IRSType, "").TrimEnd("%"c), StringComparison.OrdinalIgnoreCase) OrElse
+                   Not InRange(row, "TradeDate", TradeDate, TradeDate2) Then result.Rows.Remove(row)
+            Next
+            Return result
         End Function
 
         Public Function GetMissingBPAMRatings(ByVal DtBizDate As Date) As DataTable Implements IRadarPortFolioService.GetMissingBPAMRatings
@@ -489,8 +497,14 @@ Namespace Services
             Next
         End Sub
 
-        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Integer, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Integer) As Double Implements IRadarPortFolioService.IRSInterest
-            Return 0
+        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double Implements IRadarPortFolioService.IRSInterest
+            ' The period's net settlement on the face value: the float rate less the fixed rate (fractions) over
+            ' the period from LCD to NCD on the day-count basis, so a holding receiving the float leg (a positive
+            ' face value) gains when the float rate is above the fixed. An FRA's (arg12) is paid on its pay date
+            ' (MinValue), discounted from there to NCD at the float rate (calcFloatRate2). Rounded as the currency is.
+            Dim interest As Double = UnitFaceValue * CDbl(calcFloatRate - FixedRate) * YearFraction(LCD, NCD, DayCountBasis)
+            If arg12 AndAlso MinValue > Date.MinValue AndAlso MinValue < NCD Then interest /= 1 + CDbl(calcFloatRate2) * YearFraction(MinValue, NCD, DayCountBasis)
+            Return New UtilityService().CurrencyRound(CDec(interest), CSwapCurr)
         End Function
 
         Public Function LoadFWDHoldingbyFundNStock(ByVal qFundCode As String, ByVal qStockCode As String, ByVal qMasterID As String) As DataTable Implements IRadarPortFolioService.LoadFWDHoldingbyFundNStock
@@ -510,10 +524,19 @@ Namespace Services
         End Function
 
         Public Function ReverseFWDEvent(ByVal GroupID As String, ByVal RevAccDate As Date, ByVal RevDate As Date, ByVal KeyStr As String) As Boolean Implements IRadarPortFolioService.ReverseFWDEvent
-            Return True
+            ' The forward deal of the event leaves the holdings (the deal and holding lists read them) and its
+            ' transaction is marked reversed on the accounting date; False when the event holds no deal.
+            SetOn({"BoAAAPositionTrn"}, "qEventTrxID", GroupID, "ReversalFlag", 1, "RevDate", RevAccDate)
+            Return Not String.IsNullOrEmpty(GroupID) AndAlso Delete("BoAAAPositionMstHst", "qEventTrxID", GroupID) > 0
         End Function
 
         Public Function ReverseIRSEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date, ByVal CheckState As String) As Boolean Implements IRadarPortFolioService.ReverseIRSEvent
+            ' Each deal ticked is marked reversed on the accounting date, so it leaves the listing; with "reverse
+            ' all related" ticked (CheckState 1), so are the other deals of its holding (MasterBuyID).
+            For Each row As DataRow In ToTable.Rows
+                SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "qEventTrxID", Text(row("qEventTrxID")), "ReversalFlag", 1, "RevDate", RevAccDate)
+                If CheckState = "1" AndAlso ToTable.Columns.Contains("MasterBuyID") Then SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "MasterBuyID", Text(row("MasterBuyID")), "ReversalFlag", 1, "RevDate", RevAccDate)
+            Next
             Return True
         End Function
 
