@@ -414,7 +414,28 @@ Namespace Services
         End Sub
 
         Public Sub SaveIRSTrn(ByVal DTIRS As DataTable, ByVal GetIRSDerType As String, ByVal StockCode As String, ByVal TrnCode As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal PayDate As Date, ByVal MaturityDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal PurchaseDate As Date, ByVal CPCode As String, ByVal SettCurr As String, ByVal FixedRate As Decimal, ByVal ExcelBasis As Integer, ByVal Frequency As String, ByVal FloatIndex As String, ByVal FloatRate As Decimal, ByVal LCDFloatRate As Decimal, ByVal Remarks As String, ByVal ValCode As String, ByVal CRate As Decimal, ByVal CSwapRate As Decimal, ByVal CLCDRate As Decimal, ByVal CLCDSwapRate As Decimal, ByVal CFloatIndex As String, ByVal CSwapFloatIndex As String, ByVal IntInAdv As Boolean, ByVal TrnID As String) Implements IProcessingService.SaveIRSTrn
-            SaveSent(DTIRS)
+            ' A fixing (II) or close (IC) of swap holdings: each fund row is listed among the swap deals as an event of its
+            ' own; a fixing moves the holding on to the coupon period sent (the screen sends the next period as LCD and
+            ' NCD) at the float rate fixed, a close takes the units closed off the holding, which leaves once none are
+            ' left. Other deals' rows (an opening's) are kept as sent.
+            If TrnCode <> "II" AndAlso TrnCode <> "IC" Then
+                SaveSent(DTIRS)
+                Return
+            End If
+            Const holdings As String = "pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"
+            For Each row As DataRow In DTIRS.Rows
+                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                Dim masterID As String = Text(row("qMasterID"))
+                Insert("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", NextNo("IRST"), "MasterBuyID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
+                       "TradeDate", DealDate, "MaturityDate", MaturityDate, "LCD", LCD, "NCD", NCD, "FixedRate", FixedRate, "FloatRate", LCDFloatRate, "TranPrice", row("TranPrice"), "UnitFaceValue", row("UnitFaceValue"),
+                       "CummFV", row("CummFV"), "SCNetProceed", row("SCNetProceed"), "SettCurrency", SettCurr, "ReversalFlag", 0, "Remarks", Remarks)
+                If TrnCode = "II" Then
+                    Upsert(holdings, 1, "qMasterID", masterID, "LCD", LCD, "NCD", NCD, "PurchaseYTM", FloatRate, "ValueYTM", FloatRate)
+                Else
+                    Dim unitsLeft As Double = Num(Find("UnitFaceValue", holdings, "qMasterID", masterID)) + Num(row("UnitFaceValue"))
+                    If unitsLeft = 0 Then Delete(holdings, "qMasterID", masterID) Else Upsert(holdings, 1, "qMasterID", masterID, "UnitFaceValue", unitsLeft)
+                End If
+            Next
         End Sub
 
         Public Sub SblRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundCode As String, ByVal StockCode As String) Implements IProcessingService.SblRevaluation
