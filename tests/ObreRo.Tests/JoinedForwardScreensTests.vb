@@ -60,7 +60,9 @@ Public Class JoinedForwardScreensTests
                                                          Assert.Equal("FWDGRPJ2", myUc.txtGroupID.Text)
                                                          Assert.Equal(1, myUc.rgOpenClose.SelectedIndex)
                                                          Assert.Equal(30000D, CDec(myUc.CalcFaceValue.EditValue))
+                                                         Assert.Equal("HTKJ1", myUc.txtHedgeTagKey.Text)
                                                      End Sub)
+        Assert.Empty(Messages)
     End Sub
 
     <Fact>
