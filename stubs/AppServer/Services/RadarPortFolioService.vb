@@ -535,7 +535,7 @@ Namespace Services
             ' all related" ticked (CheckState 1), so are the other deals of its holding (MasterBuyID).
             For Each row As DataRow In ToTable.Rows
                 SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "qEventTrxID", Text(row("qEventTrxID")), "ReversalFlag", 1, "RevDate", RevAccDate)
-                If CheckState = "1" AndAlso ToTable.Columns.Contains("MasterBuyID") Then SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "MasterBuyID", Text(row("MasterBuyID")), "ReversalFlag", 1, "RevDate", RevAccDate)
+                If CheckState = "1" Then SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "MasterBuyID", Text(row("MasterBuyID")), "ReversalFlag", 1, "RevDate", RevAccDate)
             Next
             Return True
         End Function
