@@ -279,13 +279,14 @@ Namespace Services
         Public Sub RecreateFWDEvent(ByVal GroupID As String, ByVal MasterID As String, ByVal TransType As String, ByVal FundCode As String, ByVal dtTradeDate As Date, ByVal SpotDate As Date, ByVal MatDate As Date, ByVal AccDate As Date, ByVal FXDate As Date, ByVal KindfFX As Double, ByVal FwdPtBnk As Double, ByVal FIID As String, ByVal FwdPt As Decimal, ByVal FwdPtClient As Decimal, ByVal FwdPointBnk As Decimal, ByVal DealRate As Decimal, ByVal dbpurchasecost As Decimal, ByVal SettleBnkAmt As Double, ByVal WSProfit As Double, ByVal SettleCurr As String, ByVal StockCode As String, ByVal p21 As String, ByVal Remarks As String, ByVal DateTime As Date, ByVal KeyInBy As String, ByVal ParcelID As String, ByVal p26 As Boolean, ByVal AutoSettle As String, ByVal p28 As Boolean, ByVal HedgeTagKey As String, ByVal MasterBuyID As String, ByVal ValCode As String, ByVal OpenRefNo As String, ByVal PurchaseDate As Date, ByVal RefNo As String, ByVal RefRateClose As Decimal, ByVal DeliverFX As Integer) Implements IProcessingService.RecreateFWDEvent
             ' The forward deal (TransType WO opens, WC closes the holding MasterBuyID) held as its own row among the holdings
             ' (MasterID; a new one when none), as the deal listings read it, with its event (GroupID; a new one when none).
+            ' Edit reads the hedge tag key back as qEvtDeclareID and the deliverable FX flag as CrossTrade.
             Dim sGroupID As String = If(String.IsNullOrEmpty(GroupID), NextNo("FWG"), GroupID)
             Dim sMasterID As String = If(String.IsNullOrEmpty(MasterID), NextNo("FWD"), MasterID)
             Dim deal As Object() = {"qMasterID", sMasterID, "ParcelID", ParcelID, "qFundCode", FundCode, "qStockCode", StockCode, "qProductType", "FWD", "qTrnCode", TransType, "qCPCode", FIID,
                                     "TradeDate", dtTradeDate, "AccDate", AccDate, "PurchaseDate", PurchaseDate, "MaturityDate", MatDate, "PayDate", SpotDate, "UnitFaceValue", KindfFX, "TranPrice", DealRate,
                                     "fRefPrice", dbpurchasecost, "fTranRefPrice", RefRateClose, "WSPrice", FwdPt, "WSProfit", WSProfit, "WSSettledValue", SettleBnkAmt, "SettCurrency", SettleCurr,
                                     "ContractNote", RefNo, "ValCode", ValCode, "MasterBuyID", If(TransType = "WO" AndAlso String.IsNullOrEmpty(MasterBuyID), sMasterID, MasterBuyID), "vaHedgeTagKey", HedgeTagKey,
-                                    "Remarks", Remarks, "KeyInBy", KeyInBy, "KeyInDate", DateTime}
+                                    "qEvtDeclareID", HedgeTagKey, "CrossTrade", DeliverFX, "Remarks", Remarks, "KeyInBy", KeyInBy, "KeyInDate", DateTime}
             Upsert("BoAAAPositionMstHst", 1, deal.Concat(New Object() {"qEventTrxID", sGroupID}).ToArray())
             Upsert("BoAAAPositionTrn", 1, New Object() {"qEventTrxID", sGroupID}.Concat(deal).ToArray())
         End Sub
@@ -419,7 +420,28 @@ Namespace Services
         End Sub
 
         Public Sub SaveIRSTrn(ByVal DTIRS As DataTable, ByVal GetIRSDerType As String, ByVal StockCode As String, ByVal TrnCode As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal PayDate As Date, ByVal MaturityDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal PurchaseDate As Date, ByVal CPCode As String, ByVal SettCurr As String, ByVal FixedRate As Decimal, ByVal ExcelBasis As Integer, ByVal Frequency As String, ByVal FloatIndex As String, ByVal FloatRate As Decimal, ByVal LCDFloatRate As Decimal, ByVal Remarks As String, ByVal ValCode As String, ByVal CRate As Decimal, ByVal CSwapRate As Decimal, ByVal CLCDRate As Decimal, ByVal CLCDSwapRate As Decimal, ByVal CFloatIndex As String, ByVal CSwapFloatIndex As String, ByVal IntInAdv As Boolean, ByVal TrnID As String) Implements IProcessingService.SaveIRSTrn
-            SaveSent(DTIRS)
+            ' A fixing (II) or close (IC) of swap holdings: each fund row is listed among the swap deals as an event of its
+            ' own; a fixing moves the holding on to the coupon period sent (the screen sends the next period as LCD and
+            ' NCD) at the float rate fixed, a close takes the units closed off the holding, which leaves once none are
+            ' left. Other deals' rows (an opening's) are kept as sent.
+            If TrnCode <> "II" AndAlso TrnCode <> "IC" Then
+                SaveSent(DTIRS)
+                Return
+            End If
+            Const holdings As String = "pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"
+            For Each row As DataRow In DTIRS.Rows
+                If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                Dim masterID As String = Text(row("qMasterID"))
+                Insert("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", NextNo("IRST"), "MasterBuyID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
+                       "TradeDate", DealDate, "MaturityDate", MaturityDate, "LCD", LCD, "NCD", NCD, "FixedRate", FixedRate, "FloatRate", LCDFloatRate, "TranPrice", row("TranPrice"), "UnitFaceValue", row("UnitFaceValue"),
+                       "CummFV", row("CummFV"), "SCNetProceed", row("SCNetProceed"), "SettCurrency", SettCurr, "ReversalFlag", 0, "Remarks", Remarks)
+                If TrnCode = "II" Then
+                    Upsert(holdings, 1, "qMasterID", masterID, "LCD", LCD, "NCD", NCD, "PurchaseYTM", FloatRate, "ValueYTM", FloatRate)
+                Else
+                    Dim unitsLeft As Double = Num(Find("UnitFaceValue", holdings, "qMasterID", masterID)) + Num(row("UnitFaceValue"))
+                    If unitsLeft = 0 Then Delete(holdings, "qMasterID", masterID) Else Upsert(holdings, 1, "qMasterID", masterID, "UnitFaceValue", unitsLeft)
+                End If
+            Next
         End Sub
 
         Public Sub SblRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundCode As String, ByVal StockCode As String) Implements IProcessingService.SblRevaluation
