@@ -28,6 +28,12 @@ Public Module Calendar
         Return result
     End Function
 
+    ''' <summary>The day a corporate event takes its holdings on: the last business day before the
+    ''' ex-date for holding basis 0 (T-1), else the ex-date itself (T).</summary>
+    Public Function HoldingDate(ByVal exDate As Date, ByVal basis As Integer) As Date
+        Return If(basis = 0, AddWorkDays(exDate, -1), exDate)
+    End Function
+
     ''' <summary>Rounds to the decimal places: option 1 rounds up, 2 rounds down, else half away from zero.</summary>
     Public Function Round(ByVal amount As Decimal, ByVal decimals As Integer, ByVal roundOption As Integer) As Decimal
         Dim factor As Decimal = CDec(Math.Pow(10, Math.Max(0, decimals)))

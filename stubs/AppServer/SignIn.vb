@@ -36,6 +36,13 @@ Public Module SignIn
         End SyncLock
     End Function
 
+    ''' <summary>The user of the latest Login event: the one at the client, as the service calls the
+    ''' stand-in answers carry no user of their own.</summary>
+    Public Function LastUser() As String
+        Dim logins As DataRow() = Store.Table("_UserAuthenticationLog").Select("Event_Type = 'Login'")
+        Return If(logins.Length = 0, "", CStr(logins.OrderBy(Function(r) CDate(Store.ToType(r("Event_Time"), GetType(Date)))).Last()("U_ID")))
+    End Function
+
     Private Function Flag(ByVal row As DataRow, ByVal column As String) As Boolean
         Return row.Table.Columns.Contains(column) AndAlso Not IsDBNull(row(column)) AndAlso CBool(Store.ToType(row(column), GetType(Boolean)))
     End Function

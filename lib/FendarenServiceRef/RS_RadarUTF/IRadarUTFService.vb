@@ -40,7 +40,7 @@ Namespace RS_RadarUTF
         <OperationContract()>
         Function GetDailyIncomeDistribution(ByVal DailyStockCode As String, ByVal yyyy As String, ByVal yyyy2 As String) As DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable
         <OperationContract()>
-        Function GetDataAfterCorpEvt(ByVal TBasis As Integer, ByVal UnitMultiply As Decimal, ByVal CorpEvtDate As Date, ByVal CorpEvtCode As String, ByVal RoundingOpt As Integer, ByVal RoundingDecPoint As String) As Object
+        Function GetDataAfterCorpEvt(ByVal TBasis As Integer, ByVal UnitMultiply As Decimal, ByVal CorpEvtDate As Date, ByVal CorpEvtCode As String, ByVal RoundingOpt As Integer, ByVal RoundingDecPoint As String) As DataTable
         <OperationContract()>
         Function GetDataByRSPNo(ByVal RSPNo As String) As DsProUTFFo.aaUTFRSPSdfDataTable
         <OperationContract()>

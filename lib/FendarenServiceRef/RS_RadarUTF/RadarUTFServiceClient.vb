@@ -80,7 +80,7 @@ Namespace RS_RadarUTF
             Return Channel.GetDailyIncomeDistribution(DailyStockCode, yyyy, yyyy2)
         End Function
 
-        Public Function GetDataAfterCorpEvt(ByVal TBasis As Integer, ByVal UnitMultiply As Decimal, ByVal CorpEvtDate As Date, ByVal CorpEvtCode As String, ByVal RoundingOpt As Integer, ByVal RoundingDecPoint As String) As Object Implements IRadarUTFService.GetDataAfterCorpEvt
+        Public Function GetDataAfterCorpEvt(ByVal TBasis As Integer, ByVal UnitMultiply As Decimal, ByVal CorpEvtDate As Date, ByVal CorpEvtCode As String, ByVal RoundingOpt As Integer, ByVal RoundingDecPoint As String) As DataTable Implements IRadarUTFService.GetDataAfterCorpEvt
             Return Channel.GetDataAfterCorpEvt(TBasis, UnitMultiply, CorpEvtDate, CorpEvtCode, RoundingOpt, RoundingDecPoint)
         End Function
 

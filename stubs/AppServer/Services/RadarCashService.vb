@@ -43,10 +43,8 @@ Namespace Services
 
         ''' <summary>
         ''' Mails the fund group's placement slip as the server does, short of the network: the placements
-        ''' listed for the group but the breached ones (Uploaded B), in the body after the five lines and in
-        ''' an attachment of the format asked (EXCEL: a workbook, else a PDF), to SendTo and CC, written as an
-        ''' .eml file into the server's Outbox folder (AppServerFiles/Outbox of the temporary directory, where
-        ''' Files keeps the server's files). Answers DONE, else the reason it was not sent.
+        ''' listed for the group but the breached ones (Uploaded B), sent as Files.MailSlip sends a slip.
+        ''' Answers DONE, else the reason it was not sent.
         ''' </summary>
         Public Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarCashService.EmailPlacementSlip
             Try
@@ -60,55 +58,11 @@ Namespace Services
                     slip.Rows.Add(p("qFundCode"), p("qCPCode"), p("qStockCode"), shown(p("TradeDate"), "dd-MMM-yyyy"), shown(p("MaturityDate"), "dd-MMM-yyyy"), shown(p("Tenor"), "0"), shown(p("FaceValue"), "#,##0.00"), shown(p("Rate"), "0.####"))
                 Next
                 If slip.Rows.Count = 0 Then Return "No placement of fund group " & FundGrpCode & " to send."
-                Dim table As New List(Of String) From {String.Join(" | ", slip.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))}
-                table.AddRange(slip.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" | ", r.ItemArray)))
-                Dim excel As Boolean = String.Equals(arg9, "EXCEL", StringComparison.OrdinalIgnoreCase)
-                Using mail As New Net.Mail.MailMessage(), stream As New IO.MemoryStream()
-                    mail.From = New Net.Mail.MailAddress("obrero@localhost")
-                    mail.To.Add(SendTo)
-                    If Not String.IsNullOrWhiteSpace(CC) Then mail.CC.Add(CC)
-                    mail.Subject = Subject
-                    mail.Body = String.Join(vbCrLf, {Line1, Line2, Line3, Line4, Line5, ""}.Concat(table))
-                    If excel Then
-                        Using wb As New ClosedXML.Excel.XLWorkbook()
-                            wb.AddWorksheet("Placement Slip").Cell(1, 1).InsertTable(slip)
-                            wb.SaveAs(stream)
-                        End Using
-                    Else
-                        Dim pdf As Byte() = SlipPdf(table)
-                        stream.Write(pdf, 0, pdf.Length)
-                    End If
-                    stream.Position = 0
-                    mail.Attachments.Add(New Net.Mail.Attachment(stream, "PlacementSlip_" & FundGrpCode & If(excel, ".xlsx", ".pdf")))
-                    Files.SendToOutbox(mail)
-                End Using
+                Files.MailSlip(slip, "Placement Slip", "PlacementSlip_" & FundGrpCode, Subject, SendTo, CC, {Line1, Line2, Line3, Line4, Line5}, arg9)
                 Return "DONE"
             Catch ex As Exception
                 Return ex.Message
             End Try
-        End Function
-
-        ''' <summary>A one-page PDF (landscape A4, Courier) of the lines given.</summary>
-        Private Shared Function SlipPdf(ByVal lines As IEnumerable(Of String)) As Byte()
-            Dim content As New System.Text.StringBuilder("BT /F1 9 Tf 40 555 Td 12 TL")
-            For Each line As String In lines
-                content.Append(" (").Append(line.Replace("\", "\\").Replace("(", "\(").Replace(")", "\)")).Append(") '")
-            Next
-            content.Append(" ET")
-            Dim objects As String() = {"<< /Type /Catalog /Pages 2 0 R >>", "<< /Type /Pages /Kids [3 0 R] /Count 1 >>", "<< /Type /Page /Parent 2 0 R /MediaBox [0 0 842 595] /Resources << /Font << /F1 4 0 R >> >> /Contents 5 0 R >>", "<< /Type /Font /Subtype /Type1 /BaseFont /Courier >>", "<< /Length " & content.Length & " >>" & vbLf & "stream" & vbLf & content.ToString() & vbLf & "endstream"}
-            Dim pdf As New System.Text.StringBuilder("%PDF-1.4" & vbLf)
-            Dim offsets As New List(Of Integer)
-            For i As Integer = 0 To objects.Length - 1
-                offsets.Add(pdf.Length)
-                pdf.Append(i + 1).Append(" 0 obj" & vbLf).Append(objects(i)).Append(vbLf & "endobj" & vbLf)
-            Next
-            Dim xref As Integer = pdf.Length
-            pdf.Append("xref" & vbLf & "0 " & (objects.Length + 1) & vbLf & "0000000000 65535 f " & vbLf)
-            For Each offset As Integer In offsets
-                pdf.Append(offset.ToString("0000000000")).Append(" 00000 n " & vbLf)
-            Next
-            pdf.Append("trailer << /Size " & (objects.Length + 1) & " /Root 1 0 R >>" & vbLf & "startxref" & vbLf & xref & vbLf & "%%EOF")
-            Return System.Text.Encoding.ASCII.GetBytes(pdf.ToString())
         End Function
 
         Public Sub FENNODEXCashFlowInsertDeleteCCCBRPFP(ByVal ceTodayPlacement As Boolean, ByVal ceCBCC As Boolean, ByVal ceExcludeUnsettle As Boolean) Implements IRadarCashService.FENNODEXCashFlowInsertDeleteCCCBRPFP

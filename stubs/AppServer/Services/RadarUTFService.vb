@@ -34,11 +34,27 @@ Namespace Services
         End Function
 
         Public Function CancelFOUTFTrn(ByVal TrnIDList As String) As Boolean Implements IRadarUTFService.CancelFOUTFTrn
+            ' Each transaction named ("ID1|ID2") is cancelled (status C), so the listings of pending,
+            ' approved and matched orders leave it out.
+            For Each trnID As String In EventIDs(TrnIDList)
+                UpdateFoUTFPositionTrnStatusByTrnID("C", trnID)
+            Next
             Return True
         End Function
 
+        ''' <summary>Each event named ("ID1|ID2") is cancelled: taken out of the events, unless its
+        ''' distributions are booked (Generate), which Reset takes back first. ErrMsg tells what became of
+        ''' each, one line an event (";").</summary>
         Public Sub CancelIncomeDistEvent(ByVal selectedEvents As String, ByRef ErrMsg As String) Implements IRadarUTFService.CancelIncomeDistEvent
-            ErrMsg = ""
+            Dim lines As New List(Of String)
+            For Each eventID As String In EventIDs(selectedEvents)
+                If Table("BoAAAPositionTrn").Select().Any(Function(r) r.Table.Columns.Contains("qEventID") AndAlso Same(r("qEventID"), eventID)) Then
+                    lines.Add(eventID & ": generated, reset it before cancelling")
+                Else
+                    lines.Add(eventID & ": " & If(Delete("aaUTFIncomeDistEvent", "qEventID", eventID) > 0, "cancelled", "not found"))
+                End If
+            Next
+            ErrMsg = String.Join(";", lines)
         End Sub
 
         Public Function CancelInterSwitch(ByVal Data As DataTable, ByVal rgMode As Integer, ByRef Msg As String) As Boolean Implements IRadarUTFService.CancelInterSwitch
@@ -52,8 +68,38 @@ Namespace Services
             Delete("aaUTFIncomeDistMethodSdf", "qStockCode", StockCode)
         End Sub
 
+        ''' <summary>
+        ''' Mails the fund group's order slip to the fund house as the placement slip is mailed
+        ''' (Files.MailSlip): its grouped orders (GroupedOrders, as the form lists them). Answers DONE,
+        ''' else the reason it was not sent.
+        ''' </summary>
         Public Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarUTFService.EmailOrderSlip
-            Return ""
+            Try
+                Dim slip As New DataTable("OrderSlip")
+                For Each name As String In {"Order", "Fund", "Fund House", "UTF", "Transaction", "Units", "Amount"}
+                    slip.Columns.Add(name, GetType(String))
+                Next
+                Dim shown = Function(value As Object) If(IsDBNull(value), "", CDec(Num(value)).ToString("#,##0.####", Globalization.CultureInfo.InvariantCulture))
+                For Each order As DataRow In GroupedOrders(Table("FoUTFPositionTrn").Clone(), FundGrpCode).Rows
+                    slip.Rows.Add(order("qUTFOrderID"), order("qFundCode"), order("qCPCode"), order("qStockCode"), order("qTrnCode"), shown(order("TranUnit")), shown(order("NetInvAmt")))
+                Next
+                If slip.Rows.Count = 0 Then Return "No grouped order of fund group " & FundGrpCode & " to send."
+                Files.MailSlip(slip, "Order Slip", "OrderSlip_" & FundGrpCode, Subject, SendTo, CC, {Line1, Line2, Line3, Line4, Line5}, arg9)
+                Return "DONE"
+            Catch ex As Exception
+                Return ex.Message
+            End Try
+        End Function
+
+        ''' <summary>The orders of the fund group's funds (aaAAAFundGrpAssignSdf) that UTF Order Grouping
+        ''' grouped into an order and that are not matched yet (approved: A, AA).</summary>
+        Private Shared Function GroupedOrders(Of T As DataTable)(ByVal result As T, ByVal FundGrpCode As String) As T
+            Dim funds As New HashSet(Of String)(PlainRows("aaAAAFundGrpAssignSdf", "qFundGrpCode", If(FundGrpCode, "")).Rows.Cast(Of DataRow).Select(Function(g) If(Text(g("qFundCode")), "").Trim()), StringComparer.OrdinalIgnoreCase)
+            Dim name As String = result.TableName
+            result.TableName = "FoUTFPositionTrn"
+            RowsWhere(result, Function(row) funds.Contains(If(Text(row("qFundCode")), "").Trim()) AndAlso If(Text(row("qUTFOrderID")), "").Trim() <> "" AndAlso {"A", "AA"}.Contains(If(Text(row("Uploaded")), "").Trim()))
+            result.TableName = name
+            Return result
         End Function
 
         Public Function GenerateRSPDeductionFile(ByVal U_ID As String) As String Implements IRadarUTFService.GenerateRSPDeductionFile
@@ -73,7 +119,11 @@ Namespace Services
         End Function
 
         Public Function GetAtiveCampaignCode(ByVal TradeDate As Date, ByVal FundAgentCode As String) As String Implements IRadarUTFService.GetAtiveCampaignCode
-            Return ""
+            ' The campaign of the agent's commission category (_AgentSdf) running on the trade date
+            ' (StartDate to EndDate); "" when none runs.
+            Dim category As String = Desc("qAgentComCategory", "_AgentSdf", "qAgentCode", FundAgentCode)
+            Dim running As DataRow = StoreRows("_AgentCampaignSdf", "qAgentComCategory", category).Select().FirstOrDefault(Function(r) InRange(r, "StartDate", Date.MinValue, TradeDate) AndAlso InRange(r, "EndDate", TradeDate, Date.MaxValue.AddDays(-1)))
+            Return If(running Is Nothing, "", Text(running("qCampaignCode")))
         End Function
 
         Public Function GetCompanyIDByStockCode(ByVal Stockcode As String) As String Implements IRadarUTFService.GetCompanyIDByStockCode
@@ -93,15 +143,51 @@ Namespace Services
         End Function
 
         Public Function GetCurUTFCorpList(ByVal TBasis As Boolean, ByVal TBasis2 As Date, ByVal Stock As String) As DsProUTFFo.pBoAAAPositionMstHstSelectUTFCurCorpDataTable Implements IRadarUTFService.GetCurUTFCorpList
-            Return Filtered(New DsProUTFFo.pBoAAAPositionMstHstSelectUTFCurCorpDataTable)
+            ' The holdings of the UTF on the date sent (today's where it sends 1/1/3000), which
+            ' GetDataAfterCorpEvt takes the event to.
+            Dim result As New DsProUTFFo.pBoAAAPositionMstHstSelectUTFCurCorpDataTable
+            For Each held As DataRow In HoldingsAt(Stock, TBasis2)
+                result.Rows.Add(CostFC(held), Num(held("CostSC")), Num(held("UnitFaceValue")), held("qFundCode"), Stock)
+            Next
+            result.AcceptChanges()
+            Return result
+        End Function
+
+        ''' <summary>A holding's cost in the fund's currency: its CostFC, else its CostSC (the history of
+        ''' the sample UTF holdings keeps CostSC only).</summary>
+        Private Shared Function CostFC(ByVal held As DataRow) As Decimal
+            Return CDec(Num(held(If(held.Table.Columns.Contains("CostFC") AndAlso Not IsDBNull(held("CostFC")), "CostFC", "CostSC"))))
         End Function
 
         Public Function GetDailyIncomeDistribution(ByVal DailyStockCode As String, ByVal yyyy As String, ByVal yyyy2 As String) As DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable Implements IRadarUTFService.GetDailyIncomeDistribution
             Return Filtered(New DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable)
         End Function
 
-        Public Function GetDataAfterCorpEvt(ByVal TBasis As Integer, ByVal UnitMultiply As Decimal, ByVal CorpEvtDate As Date, ByVal CorpEvtCode As String, ByVal RoundingOpt As Integer, ByVal RoundingDecPoint As String) As Object Implements IRadarUTFService.GetDataAfterCorpEvt
-            Return Nothing
+        ''' <summary>
+        ''' Each holding of the UTF on the event's holding date (Calendar.HoldingDate: T-1 for basis 0, else
+        ''' the ex-date, as GenerateCorpEvt takes them) after the event: the units it gives (TranUFV), the
+        ''' holding times the ratio (to 12 decimal places, so that 1/3 of 12,000 is 4,000) rounded to the
+        ''' unit chosen (1, 0.1, 0.01 or 100; 0 to the nearest, 1 down, 2 up), at no cost, added to the
+        ''' units and cost held before (PrevUFV, PrevCostSC and PrevCostFC), as GetCurUTFCorpList lists them.
+        ''' </summary>
+        Public Function GetDataAfterCorpEvt(ByVal TBasis As Integer, ByVal UnitMultiply As Decimal, ByVal CorpEvtDate As Date, ByVal CorpEvtCode As String, ByVal RoundingOpt As Integer, ByVal RoundingDecPoint As String) As DataTable Implements IRadarUTFService.GetDataAfterCorpEvt
+            Dim result As New DataTable("DataAfterCorpEvt")
+            For Each name As String In {"qMasterID", "qFundCode", "qStockCode"}
+                result.Columns.Add(name, GetType(String))
+            Next
+            For Each name As String In {"TranUFV", "TranCostSC", "Holding", "CostSC", "CostFC", "PrevUFV", "PrevCostSC", "PrevCostFC"}
+                result.Columns.Add(name, GetType(Decimal))
+            Next
+            Dim unit As Decimal = CDec(Num(RoundingDecPoint))
+            If unit <= 0 Then unit = 1
+            For Each held As DataRow In HoldingsAt(CorpEvtCode, Calendar.HoldingDate(CorpEvtDate, TBasis))
+                Dim units As Decimal = CDec(Num(held("UnitFaceValue")))
+                Dim costSC As Decimal = CDec(Num(held("CostSC")))
+                Dim added As Decimal = Calendar.Round(Math.Round(units * UnitMultiply, 12) / unit, 0, Choose(RoundingOpt + 1, 0, 2, 1)) * unit
+                result.Rows.Add(held("qMasterID"), held("qFundCode"), CorpEvtCode, added, 0D, units + added, costSC, CostFC(held), units, costSC, CostFC(held))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetDataByRSPNo(ByVal RSPNo As String) As DsProUTFFo.aaUTFRSPSdfDataTable Implements IRadarUTFService.GetDataByRSPNo
@@ -113,7 +199,9 @@ Namespace Services
         End Function
 
         Public Function GetDefBankAccNo(ByVal Fund As String) As String Implements IRadarUTFService.GetDefBankAccNo
-            Return ""
+            ' The fund's bank account (aaAAABankAccountSdf.qFundCode, the accounts the UTF bank account
+            ' look-up offers); "" when it has none.
+            Return Desc("qBankAccNo", "aaAAABankAccountSdf", "qFundCode", Fund)
         End Function
 
         Public Function EditOrReverseUTFTran(ByVal dt As DataTable, ByVal AccDate As Date, ByVal ActionType As Integer, ByVal ReturnUpFrontCharge As Boolean, ByRef msgCode As String, ByRef msgDesc As String) As Boolean Implements IRadarUTFService.EditOrReverseUTFTran
@@ -129,7 +217,8 @@ Namespace Services
         End Function
 
         Public Function GetFoUTFLoadDataOrder(ByVal FundGrpCode As String) As DsProUTFFo.FoUTFLoaddataorderDataTable Implements IRadarUTFService.GetFoUTFLoadDataOrder
-            Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.FoUTFLoaddataorderDataTable, "qFundGrpCode", FundGrpCode)
+            ' The fund group's grouped orders, which Email to Fund House sends (EmailOrderSlip).
+            Return GroupedOrders(New DsProUTFFo.FoUTFLoaddataorderDataTable, FundGrpCode)
         End Function
 
         Public Function GetFoUTFPositionTrnForTranApproval(ByVal DtBizDate As Date) As DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable Implements IRadarUTFService.GetFoUTFPositionTrnForTranApproval
@@ -435,11 +524,14 @@ Namespace Services
             ' UTF Order Grouping gives it one; an order edited (Remark E) takes the place of its stored
             ' row and keeps its order ID. A pending order (N) is stored approved (A) where the company
             ' does not approve its transactions (TranApproval), as Transaction Approval then counts
-            ' every transaction approved; otherwise it waits there.
+            ' every transaction approved; otherwise it waits there. Each keeps who keyed it in
+            ' (DealerKeyInBy: the signed-in user, whom Transaction Approval does not let approve it).
             ReturnValue.TableName = "FoUTFPositionTrn"
             Dim approving As Boolean = String.Equals(Setting("TranApproval"), "True", StringComparison.OrdinalIgnoreCase)
+            If Not ReturnValue.Columns.Contains("DealerKeyInBy") Then ReturnValue.Columns.Add("DealerKeyInBy", GetType(String))
             For Each order As DataRow In ReturnValue.Rows
                 If Not approving AndAlso Text(order("Uploaded")) = "N" Then order("Uploaded") = "A"
+                order("DealerKeyInBy") = SignIn.LastUser()
                 If Text(order("Remark")) = "E" Then
                     order("qUTFOrderID") = Desc("qUTFOrderID", "FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID"))
                     Delete("FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID"))

@@ -23,7 +23,13 @@ Namespace Services
         End Sub
 
         Public Function CalRatio(ByVal RadioGroupRatio As Integer, ByVal OldUnit As String, ByVal NewBonusUnit1 As String, ByVal OldUnit2 As String, ByVal TotalUnit1 As String) As Decimal Implements ITransactionService.CalRatio
-            Return 0
+            ' The units an event gives for each old unit held (the ratio GenerateCorpEvt and the UTF event
+            ' apply to a holding), from the unit fields of the ratio type chosen: 0 new bonus units / old
+            ' units, 1 (new total units - old units) / old units. Type 2 is the ratio the user types, which
+            ' is not sent, and no old units give no ratio: 0.
+            Dim oldUnits As Decimal = CDec(Num(If(RadioGroupRatio = 0, OldUnit, OldUnit2)))
+            If RadioGroupRatio > 1 OrElse oldUnits = 0 Then Return 0
+            Return If(RadioGroupRatio = 0, CDec(Num(NewBonusUnit1)), CDec(Num(TotalUnit1)) - oldUnits) / oldUnits
         End Function
 
         Public Sub DeleteDeclareCorpEvt(ByVal evtIDString As String) Implements ITransactionService.DeleteDeclareCorpEvt
@@ -73,7 +79,7 @@ Namespace Services
                 Dim evtExDate As Date = CDate(ToType(decl("ExecuteDate"), GetType(Date)))
                 Dim payDate As Object = If(IsDBNull(field("SettleDate")), evtExDate, field("SettleDate"))
                 Dim settleCurr As String = If(i < currencies.Length AndAlso currencies(i).Trim() <> "", currencies(i).Trim(), Text(field("SettleCurr")))
-                Dim holdDate As Date = If(rate("TBasis") = 0, Calendar.AddWorkDays(evtExDate, -1), evtExDate)
+                Dim holdDate As Date = Calendar.HoldingDate(evtExDate, CInt(rate("TBasis")))
                 Dim booked As New List(Of String)
                 If Cycle = 0 AndAlso Not Table("BoAAAPositionTrn").Select().Any(Function(r) r.Table.Columns.Contains("qEvtDeclareID") AndAlso Same(r("qEvtDeclareID"), Text(decl("qEvtDeclareID")))) Then
                     For Each last As DataRow In HoldingsOn(holdDate, "qStockCode", stock)
