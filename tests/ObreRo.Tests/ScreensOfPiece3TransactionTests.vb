@@ -306,7 +306,7 @@ Public Class ScreensOfPiece3TransactionTests
     End Sub
 
     <Fact>
-    Public Sub CorporateEventDeclarationRefusesADividendWithNoTaxRateAndSavesTheNewEventNumbered()
+    Public Sub CorporateEventDeclarationRefusesADividendWithNoTaxRateSavesTheNewEventNumberedAndWorksOutARatio()
         SignIn()
         Dim oUC As New UcRPCorpEvtDeclaration
         Dim remark As String = "H19C dividend " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -339,6 +339,19 @@ Public Class ScreensOfPiece3TransactionTests
                                                            ' The settlement currency, left empty, is the stock's.
                                                            Assert.Equal("MYR", Convert.ToString(saved("SettleCurr")))
                                                            Assert.Equal("F", Convert.ToString(saved("Uploaded")))
+
+                                                           ' The next event's ratio is worked out from the units of the ratio type chosen
+                                                           ' as a unit field is left: (13 - 10) / 10, then 1 / 4.
+                                                           Find(Of CheckEdit)(oUC, "ChkNewEvt").Checked = True
+                                                           Dim ratioOf = Function(type As Integer, oldField As String, oldUnits As String, newField As String, newUnits As String) As String
+                                                                             Find(Of RadioGroup)(oUC, "RadioGroupRatio").SelectedIndex = type
+                                                                             Find(Of TextEdit)(oUC, oldField).Text = oldUnits
+                                                                             Find(Of TextEdit)(oUC, newField).Text = newUnits
+                                                                             GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of TextEdit)(oUC, newField), {EventArgs.Empty})
+                                                                             Return Find(Of TextEdit)(oUC, "txtRatio").Text
+                                                                         End Function
+                                                           Assert.Equal("0.3", ratioOf(1, "txtOldUnit2", "10", "txtTotalUnit1", "13"))
+                                                           Assert.Equal("0.25", ratioOf(0, "txtOldUnit", "4", "txtNewBonusUnit1", "1"))
                                                        End Sub)
     End Sub
 

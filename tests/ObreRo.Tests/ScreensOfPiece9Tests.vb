@@ -580,7 +580,7 @@ Public Class ScreensOfPiece9Tests
     End Sub
 
     <Fact>
-    Public Sub UtfCorporateEventOpensWithoutErrorsAndLoadsTheDeclaredEventChosen()
+    Public Sub UtfCorporateEventLoadsTheDeclaredEventChosenAndPreviewsTheHoldingsAfterIt()
         SignIn()
         Dim ucUTFCorpEvt As New ObreRo.UcUTFCorporateEvt
         Dim openMessages As String() = Nothing
@@ -588,16 +588,33 @@ Public Class ScreensOfPiece9Tests
         Dim remarks As String = Nothing
         Dim tranDesc As String = Nothing
         Dim saveEnabled As Boolean = False
+        Dim ratio As String = Nothing, held As String() = Nothing, after As String() = Nothing
+        Dim validated = Sub(c As Control) GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Dim shown = Function(grid As String, columns As String()) CType(Find(Of DevExpress.XtraGrid.GridControl)(ucUTFCorpEvt, grid).DataSource, DataTable).Rows.Cast(Of DataRow) _
+                        .Select(Function(r) String.Join(" ", columns.Select(Function(c) If(TypeOf r(c) Is Decimal, CDec(r(c)).ToString("0.##", Globalization.CultureInfo.InvariantCulture), CStr(r(c)))))).OrderBy(Function(x) x).ToArray()
         OpenTab(ucUTFCorpEvt, "UTF Corporate Event",
                 Sub()
                     openMessages = Messages.ToArray()
                     Dim declareID = Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFCorpEvt, "CmbEvtDeclareID")
                     declareID.SetMyValue("UTFDEC91")
-                    GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(declareID, {EventArgs.Empty})
+                    validated(declareID)
                     stock = Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFCorpEvt, "CmbStock").EditValue
                     remarks = Find(Of MemoEdit)(ucUTFCorpEvt, "MemoEditRemarks").Text
                     tranDesc = Find(Of TextEdit)(ucUTFCorpEvt, "txtTranDesc").Text
                     saveEnabled = Find(Of Button)(ucUTFCorpEvt, "BtnCorpSave").Enabled
+                    ' 1 bonus unit for 3 held instead, rounded down to 0.01: the ratio is worked out as the
+                    ' old units are left, and the preview lists the holdings of T-1 (6 June 2031) before and
+                    ' after the event.
+                    Dim oldUnits = Find(Of TextEdit)(ucUTFCorpEvt, "txtOldUnit")
+                    ' the user moves from the event ID (left, it loads its event) into the old units
+                    ucUTFCorpEvt.ActiveControl = oldUnits
+                    oldUnits.Text = "3"
+                    validated(oldUnits)
+                    ratio = Find(Of TextEdit)(ucUTFCorpEvt, "txtRatio").Text
+                    Find(Of ComboBoxEdit)(ucUTFCorpEvt, "cboRoundingOpt").SelectedIndex = 1
+                    ucUTFCorpEvt.XtraTabCorpEvt.SelectedTabPage = ucUTFCorpEvt.XtraTabPageCorpEvtPreview
+                    held = shown("GridControlCurrent", {"qFundCode", "UnitFaceValue"})
+                    after = shown("GridControlCorp", {"qFundCode", "PrevUFV", "TranUFV", "Holding", "CostSC"})
                 End Sub)
         Assert.Empty(openMessages)
         Assert.Empty(Messages)
@@ -606,6 +623,9 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal("UTF Bonus Issue", tranDesc)
         ' An event not yet uploaded may still be changed.
         Assert.True(saveEnabled)
+        Assert.Equal(1D / 3D, CDec(ratio))
+        Assert.Equal({"FUND01 15000", "FUND02 8000", "FUND04 5000"}, held)
+        Assert.Equal({"FUND01 15000 5000 20000 16650", "FUND02 8000 2666.66 10666.66 8800", "FUND04 5000 1666.66 6666.66 5400"}, after)
     End Sub
 
     ''' <summary>Runs the step with the end of day integration marked completed (the company setting the

@@ -156,19 +156,28 @@ Public Class UtfScreensTests
         Assert.All(saved, Sub(r) Assert.Equal("B5A", CStr(r("BatchID"))))
     End Sub
 
-    ' UTF > UTF Entry: an order with no amount or units is refused; a purchase of a stock for a fund
-    ' through an agent takes its charges, is added to the list and saved, and is listed again.
+    ' UTF > UTF Entry: the fund chosen fills its agent, bank account and the agent's running campaign;
+    ' an order with no amount or units is refused; a purchase of a stock for a fund through an agent
+    ' takes its charges, is added to the list and saved, and is listed again.
     <Fact>
     Public Sub UtfEntryAddsAPurchaseWithItsChargesAndSavesIt()
         SignIn()
+        ' The stand-in takes the user who signed in last as the one keying in (another test may have
+        ' signed someone else in).
+        FendarenServiceRef.FendarenServices.SecurityService.Authentication(FendarenServiceRef.FendarenServices.SecurityManager.BuildAuthenticationString("admin", "Admin@2026"), "127.0.0.1", Environment.MachineName, "", "")
         Dim UC As New ObreRo.UcUTFEntry()
         Dim refused As String() = Nothing, chargeCode As String = Nothing, saved As String() = Nothing
-        Dim tradeDate As Object = Nothing, relisted As List(Of String) = Nothing
+        Dim tradeDate As Object = Nothing, relisted As List(Of String) = Nothing, filled As String() = Nothing
         Dim reference As String = "REF5-" & Guid.NewGuid().ToString("N").Substring(0, 6)
         OpenTab(UC, "UTF Entry", Sub()
-                                     tradeDate = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpTradeDate").EditValue
+                                     Dim tradeDateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpTradeDate")
+                                     tradeDate = tradeDateEdit.EditValue
+                                     ' On 2 January 2026 FUND01's agent AGT01 runs campaign CAMPAI01.
+                                     tradeDateEdit.EditValue = #1/2/2026#
                                      Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("UTF5GRW")
                                      Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbAccountCode").SetMyValue("FUND01")
+                                     filled = {"cmbAgentCode", "cmbBankAccNo", "cmbCampaignCode"}.Select(Function(n) CStr(Find(Of FendarenControls.FendarenLookUpEdit)(UC, n).EditValue)).ToArray()
+                                     tradeDateEdit.EditValue = tradeDate
                                      Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbAgentCode").SetMyValue("AGT5")
                                      Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbCampaignCode").SetMyValue("N/A")
                                      Messages.Clear()
@@ -185,6 +194,7 @@ Public Class UtfScreensTests
                                      relisted = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcOrderList"), "ThirdPartyRefId")
                                  End Sub)
         Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), CDate(tradeDate))
+        Assert.Equal({"AGT01", "BANKAC01", "CAMPAI01"}, filled)
         Assert.Equal({"Both order amount and order units cannot be zero!"}, refused)
         Assert.Equal("CHG5", chargeCode)
         Assert.Equal({"Data Successfully Saved."}, saved)
@@ -193,24 +203,40 @@ Public Class UtfScreensTests
         Assert.Equal("FUND01", CStr(row("qFundCode")))
         Assert.Equal(5000D, CDec(row("GrossProceed")))
         Assert.Equal(250D, CDec(row("UpfrontCharge")))
+        Assert.Equal("BANKAC01", CStr(row("qBankAccNo")))
         Assert.Contains(reference, relisted)
         ' Stored as an order of its own, in no order yet and pending approval (the sample company approves
-        ' its transactions): Transaction Approval lists it on its trade day and approves it, then UTF Order
-        ' Grouping lists it pending and groups it.
+        ' its transactions), keyed in by admin: Transaction Approval lists it on its trade day, where admin
+        ' may not approve it and newuser does; then UTF Order Grouping lists it pending and groups it.
         Dim trnID As String = CStr(row("qUTFTrnID"))
         Assert.NotEqual("NEW", trnID)
         Assert.Equal("", CStr(row("qUTFOrderID")))
         Assert.Equal("N", CStr(row("Uploaded")))
-        Dim approval As New ObreRo.UcRPTranApproval
-        OpenTab(approval, "Transaction Approval", Sub()
-                                                      approval.DtBizDate.DateTime = CDate(tradeDate)
-                                                      approval.CmbCAClass.SelectedIndex = 3
-                                                      Dim listed As List(Of String) = ListedIn(approval.GridTran, "DealID")
-                                                      approval.GridViewTran.FocusedRowHandle = listed.IndexOf(trnID)
-                                                      approval.GridViewTran.SelectRow(listed.IndexOf(trnID))
-                                                      Answers.Enqueue(DialogResult.Yes)
-                                                      approval.BtnApprove.PerformClick()
-                                                  End Sub)
+        Assert.Equal("admin", CStr(row("DealerKeyInBy")))
+        Dim approve = Sub()
+                          Dim approval As New ObreRo.UcRPTranApproval
+                          OpenTab(approval, "Transaction Approval", Sub()
+                                                                        approval.DtBizDate.DateTime = CDate(tradeDate)
+                                                                        approval.CmbCAClass.SelectedIndex = 3
+                                                                        Dim listed As List(Of String) = ListedIn(approval.GridTran, "DealID")
+                                                                        approval.GridViewTran.FocusedRowHandle = listed.IndexOf(trnID)
+                                                                        approval.GridViewTran.SelectRow(listed.IndexOf(trnID))
+                                                                        Answers.Enqueue(DialogResult.Yes)
+                                                                        approval.BtnApprove.PerformClick()
+                                                                    End Sub)
+                      End Sub
+        Messages.Clear()
+        approve()
+        Assert.Contains("Dealer ID must be different with Approver ID", Messages)
+        Assert.Equal("N", CStr(StoreRows("FoUTFPositionTrn", "qUTFTrnID = '" & trnID & "'").Single()("Uploaded")))
+        Answers.Clear()
+        Dim admin = FendarenServiceRef.FendarenServices.SecurityManager.CurrentUser
+        FendarenServiceRef.FendarenServices.SecurityManager.CurrentUser = FendarenServiceRef.FendarenServices.SettingService.Get_UserByUserID("newuser")(0)
+        Try
+            approve()
+        Finally
+            FendarenServiceRef.FendarenServices.SecurityManager.CurrentUser = admin
+        End Try
         Assert.Equal("A", CStr(StoreRows("FoUTFPositionTrn", "qUTFTrnID = '" & trnID & "'").Single()("Uploaded")))
         Dim grouping As New ObreRo.UcUTFGroupOrder
         Dim pending As String() = Nothing
