@@ -528,10 +528,11 @@ Namespace Services
             ' (DealerKeyInBy: the signed-in user, whom Transaction Approval does not let approve it).
             ReturnValue.TableName = "FoUTFPositionTrn"
             Dim approving As Boolean = String.Equals(Setting("TranApproval"), "True", StringComparison.OrdinalIgnoreCase)
+            Dim keyedBy As String = SignIn.LastUser()
             If Not ReturnValue.Columns.Contains("DealerKeyInBy") Then ReturnValue.Columns.Add("DealerKeyInBy", GetType(String))
             For Each order As DataRow In ReturnValue.Rows
                 If Not approving AndAlso Text(order("Uploaded")) = "N" Then order("Uploaded") = "A"
-                order("DealerKeyInBy") = SignIn.LastUser()
+                order("DealerKeyInBy") = keyedBy
                 If Text(order("Remark")) = "E" Then
                     order("qUTFOrderID") = Desc("qUTFOrderID", "FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID"))
                     Delete("FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID"))
