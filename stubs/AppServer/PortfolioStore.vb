@@ -31,6 +31,14 @@ Public Module PortfolioStore
         Return Filtered(result, columnValues)
     End Function
 
+    ''' <summary>
+    ''' True unless the trade of the unsettled view (pv_BoAAAPositionTrnSelectUnSettleTrn) is marked settled (SettFlag 1):
+    ''' a settlement holds it until reversed.
+    ''' </summary>
+    Public Function Unsettled(ByVal row As DataRow) As Boolean
+        Return Not (row.Table.Columns.Contains("SettFlag") AndAlso Text(row("SettFlag")) = "1")
+    End Function
+
     ''' <summary>The sum of the column over the store's rows of the table named that match the (column, value) pairs.</summary>
     Public Function SumOf(ByVal tableName As String, ByVal column As String, ByVal ParamArray columnValues() As Object) As Decimal
         Dim rows As DataTable = Listing(tableName, columnValues)

@@ -7,6 +7,7 @@ Imports System.Globalization
 ''' matches any row), Nothing matches any row and a column the store's table lacks filters nothing.
 ''' FilteredFrom reads a view's or look-up's rows from its base table; FilteredBetween keeps a date range.
 ''' DynamicLookUp: the (key, description) rows of a store table named by the caller.
+''' LatestRate / ExchangeRate: the stored currency rates (aaAAACurrencyRateSdf) on a date.
 ''' Upsert: updates the store's row with the key pairs given (the first keyCount pairs), or adds it.
 ''' </summary>
 Public Module SdfStore
@@ -75,6 +76,29 @@ Public Module SdfStore
         Next
         result.AcceptChanges()
         Return result
+    End Function
+
+    ''' <summary>
+    ''' The latest stored rate row (aaAAACurrencyRateSdf) of the currency in the other currency (qCommodityCurrID,
+    ''' qPriceCurrID), dated on or before the date given; Nothing where none is stored.
+    ''' </summary>
+    Public Function LatestRate(ByVal currency As String, ByVal inCurrency As String, ByVal onDate As Date) As DataRow
+        Dim dated = Function(r As DataRow) CDate(ToType(r("CurrencyDate"), GetType(Date)))
+        Return Table("aaAAACurrencyRateSdf").Select().Where(Function(r) Matches(r, {"qCommodityCurrID", currency, "qPriceCurrID", inCurrency}) AndAlso Not IsDBNull(r("CurrencyDate")) AndAlso dated(r).Date <= onDate.Date).OrderByDescending(dated).FirstOrDefault()
+    End Function
+
+    ''' <summary>
+    ''' How much of the second currency one unit of the first is worth on the date: 1 in its own currency, else
+    ''' the buy rate of the latest stored rate of the pair (LatestRate), or the inverse of the reverse pair's;
+    ''' 0 where neither is stored.
+    ''' </summary>
+    Public Function ExchangeRate(ByVal fromCurrency As String, ByVal toCurrency As String, ByVal onDate As Date) As Decimal
+        If Same(fromCurrency, toCurrency) Then Return 1D
+        Dim rate As DataRow = LatestRate(fromCurrency, toCurrency, onDate)
+        If rate IsNot Nothing Then Return CDec(Val(Text(rate("BuyRate"))))
+        rate = LatestRate(toCurrency, fromCurrency, onDate)
+        If rate Is Nothing OrElse Val(Text(rate("BuyRate"))) = 0 Then Return 0D
+        Return 1D / CDec(Val(Text(rate("BuyRate"))))
     End Function
 
     Private Function MatchesPattern(ByVal row As DataRow, ByVal columnValues() As Object) As Boolean

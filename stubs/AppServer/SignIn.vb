@@ -36,6 +36,15 @@ Public Module SignIn
         End SyncLock
     End Function
 
+    ''' <summary>
+    ''' The user of the last sign-in answered ("" before any): the stand-in's caller where an operation names none,
+    ''' as the server knows its caller by the session.
+    ''' </summary>
+    Public Function SignedInUser() As String
+        Dim logins As DataRow() = Store.Table("_UserAuthenticationLog").Select().Where(Function(r) Store.Matches(r, {"Event_Type", "Login"})).ToArray()
+        Return If(Store.Text(logins.OrderByDescending(Function(r) CDate(Store.ToType(r("Event_Time"), GetType(Date)))).Select(Function(r) r("U_ID")).FirstOrDefault()), "")
+    End Function
+
     Private Function Flag(ByVal row As DataRow, ByVal column As String) As Boolean
         Return row.Table.Columns.Contains(column) AndAlso Not IsDBNull(row(column)) AndAlso CBool(Store.ToType(row(column), GetType(Boolean)))
     End Function

@@ -357,6 +357,8 @@ Public Class ScreensOfPiece3TransactionTests
                                                      Dim listed As List(Of String) = ListedIn(grid, "qEventTrxID")
                                                      Assert.Contains("STLH19C01", listed)
                                                      Assert.Contains("STLH19C02", listed)
+                                                     ' TRX00000001 is settled (SET0001): not listed as unsettled.
+                                                     Assert.DoesNotContain("TRX00000001", listed)
                                                      Assert.All(ListedIn(grid, "qProductType"), Sub(p) Assert.Equal("EQT", p))
 
                                                      Dim row As Integer = listed.IndexOf("STLH19C02")
@@ -374,20 +376,42 @@ Public Class ScreensOfPiece3TransactionTests
                                                      Assert.DoesNotContain("STLH19C02", ListedIn(grid, "qEventTrxID"))
                                                      Assert.Contains("STLH19C01", ListedIn(grid, "qEventTrxID"))
 
-                                                     ' Reverse lists the sample settlements and the one stored, with the payment mode,
-                                                     ' accounting date and remarks sent; reversed, it leaves the list.
+                                                     ' Reverse lists the settlements settled by the settlement date: on 7 Dec 2026 the sample
+                                                     ' SET0001 alone; on the business date also SET0002 and the one stored, with the payment
+                                                     ' mode, accounting date, remarks, description and trade sent; reversed, it leaves the list.
                                                      Find(Of ComboBoxEdit)(oUC, "CmbAction").SelectedIndex = 1
+                                                     Dim settleDate As DateEdit = Find(Of DateEdit)(oUC, "dtpSettleDate")
+                                                     Dim bizDate As Date = settleDate.DateTime
+                                                     settleDate.DateTime = #12/7/2026#
                                                      Press(oUC, "btnListTran")
-                                                     Assert.Contains("SET0001", ListedIn(grid, "qSettleID"))
+                                                     Assert.Equal({"SET0001"}, ListedIn(grid, "qSettleID").ToArray())
+                                                     settleDate.DateTime = bizDate
+                                                     Press(oUC, "btnListTran")
+                                                     Assert.Contains("SET0002", ListedIn(grid, "qSettleID"))
                                                      Dim settlement As DataRow = CType(grid.DataSource, DataTable).Select("qEventTrxID = 'STLH19C02'").Single()
                                                      Assert.Equal("PAYMEN01", Convert.ToString(settlement("qPaymentModeID")))
                                                      Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), CDate(settlement("AccDate")))
                                                      Assert.Equal("Settled in full", Convert.ToString(settlement("TrnRemark")))
+                                                     Assert.Equal({"Equity sale", "STLH19C02"}, {Convert.ToString(settlement("TrnDesc")), Convert.ToString(settlement("EventID"))})
                                                      Dim settleID As String = Convert.ToString(settlement("qSettleID"))
+                                                     ' Edit Reversal Date's listing names the user who settled it.
+                                                     Assert.Equal("admin", Convert.ToString(StoreRows("pBoAAASettTran").Single(Function(r) Convert.ToString(r("qSettleID")) = settleID)("KeyInBy")))
                                                      TickCell(grid, ListedIn(grid, "qSettleID").IndexOf(settleID), "Selection")
                                                      Press(oUC, "btnSaveSett")
                                                      Assert.Contains("Reversed 1 records.", Messages)
                                                      Assert.DoesNotContain(settleID, ListedIn(grid, "qSettleID"))
+
+                                                     ' The trade is unsettled again: listed, and it settles once more.
+                                                     Find(Of ComboBoxEdit)(oUC, "CmbAction").SelectedIndex = 0
+                                                     Press(oUC, "btnListTran")
+                                                     listed = ListedIn(grid, "qEventTrxID")
+                                                     Assert.Contains("STLH19C02", listed)
+                                                     TickCell(grid, listed.IndexOf("STLH19C02"), "Selection")
+                                                     Pick(oUC, "cmbPayMode", "PAYMEN01")
+                                                     Messages.Clear()
+                                                     Press(oUC, "btnSaveSett")
+                                                     Assert.Contains(String.Format(MYLanguage.Str_TotalSettledRecords, 1), Messages)
+                                                     Assert.DoesNotContain("STLH19C02", ListedIn(grid, "qEventTrxID"))
                                                  End Sub)
         Finally
             eodDone("S_Value") = eodBefore

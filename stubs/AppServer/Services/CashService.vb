@@ -198,7 +198,24 @@ Namespace Services
         End Function
 
         Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal arg1 As String, ByVal Trade As Date) As DataTable Implements ICashService.GetPositionTrnbyTrnCodeFundCodeTradeDate
-            Return Filtered(Table("BoAAAPositionTrn").Clone())
+            ' The fund's cash deals of the transaction code (HP: the banker's acceptances Cash Deal Entry books as cash
+            ' events) traded on the date, as Cash Deal Entry's listing gives them, less those sold (SellBA); each with the
+            ' amount paid as its purchase capital and cost, and its trade date as its value date.
+            Dim result As DataTable = New RadarCashService().GetCashTrnListingByFundAndDate(FundCode, Trade)
+            result.Columns.Add("TranBuyCapital", GetType(Double))
+            result.Columns.Add("CostSC", GetType(Double))
+            result.Columns.Add("ValueDate", GetType(Date))
+            For Each row As DataRow In result.Rows
+                If Not Same(row("qTrnCode"), arg1) OrElse Sold(row("qEventTrxID")) Then
+                    row.Delete()
+                    Continue For
+                End If
+                row("TranBuyCapital") = Num(Find("PaidAmount", "BoCshEventTrn", "qEventTrxID", row("qEventTrxID")))
+                row("CostSC") = row("TranBuyCapital")
+                row("ValueDate") = row("TradeDate")
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetTransactionbyGroupID(ByVal ParcelID As String) As DsProCshBo.BoAAAPositionTrnDataTable Implements ICashService.GetTransactionbyGroupID
@@ -272,7 +289,27 @@ Namespace Services
         End Function
 
         Public Function SellBA(ByVal EventTrxID As String, ByVal AccDate As Date, ByVal BuyYTM As Double, ByVal ValueDate As Date, ByVal FinancialInstitutionCode As String, ByVal Desc As String) As Boolean Implements ICashService.SellBA
+            ' The banker's acceptance bought under the cash event (HP) sold to the financial institution: booked as a cash
+            ' event of its own (HS, the sale code of HP as SS and BS are of SP and BP) traded on the date given, naming the
+            ' purchase (MasterBuyID), so the acceptance leaves the list of those held. Its figures are the screen's: the
+            ' proceeds at the discount rate (a fraction) over the days from the value date to maturity, the interest earned
+            ' at the purchase rate from the purchase's value date (its trade date), and the gain over the amount paid.
+            ' False when no unsold acceptance has that event.
+            Dim bought As DataRow = Table("BoCshEventTrn").Select().FirstOrDefault(Function(r) Matches(r, {"qEventTrxID", If(EventTrxID, ""), "qTrnCode", "HP"}))
+            If bought Is Nothing OrElse Sold(EventTrxID) Then Return False
+            Dim dated = Function(column As String) CDate(ToType(bought(column), GetType(Date)))
+            Dim face As Double = Num(bought("UnitFaceValue"))
+            Dim proceeds As Double = face + Math.Round(face / 365 * BuyYTM * DateDiff(DateInterval.Day, dated("MaturityDate"), ValueDate), 2)
+            Dim earned As Double = Math.Round(face / 365 * Num(bought("TranYTM")) * DateDiff(DateInterval.Day, dated("TradeDate"), ValueDate), 2)
+            Store.Insert("BoCshEventTrn", "qEventTrxID", NextNo("CSE"), "qTrnCode", "HS", "MasterBuyID", EventTrxID, "ParcelID", bought("ParcelID"), "qFundCode", bought("qFundCode"), "qStockCode", bought("qStockCode"),
+                         "qCPCode", FinancialInstitutionCode, "SettCurrency", bought("SettCurrency"), "TradeDate", AccDate.Date, "ValueDate", ValueDate.Date, "MaturityDate", bought("MaturityDate"), "TranYTM", BuyYTM,
+                         "UnitFaceValue", face, "SCNetProceed", proceeds, "TranIncome", earned, "TranGains", proceeds - earned - Num(bought("PaidAmount")), "Remarks", Desc, "KeyInDate", Date.Now)
             Return True
+        End Function
+
+        ''' <summary>True when a sale (SellBA) of the banker's acceptance bought under that cash event is booked.</summary>
+        Private Shared Function Sold(ByVal eventTrxID As Object) As Boolean
+            Return Table("BoCshEventTrn").Select().Any(Function(r) Matches(r, {"qTrnCode", "HS", "MasterBuyID", Text(eventTrxID)}))
         End Function
 
         ''' <summary>Sets the settlement leg flag of the stored cash flow; False when no cash flow has that ID.</summary>

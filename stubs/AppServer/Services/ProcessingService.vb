@@ -481,14 +481,15 @@ Namespace Services
             ' Each record is "trade ID,amount settled,adjustment,bank account[~second account],...". A trade still
             ' unsettled is settled under a new settlement ID, accounted on the date given (on its own later
             ' settlement date when the settlement is not backdated: a future settlement), with the payment mode,
-            ' reference and remarks sent: it leaves the unsettled view, and each settlement listing (the reversal
+            ' reference and remarks sent, keyed in by the user signed in: it leaves the unsettled view (marked settled,
+            ' SettFlag 1, under the settlement, until a reversal unmarks it), and each settlement listing (the reversal
             ' view, the listing by accounting date, the settlement and its detail) takes the columns its table
             ' declares. A record naming no unsettled trade is not settled.
             RecActSettle = 0
             RecActNotSettle = 0
             For Each record As String In If(arrDataIn, New String() {}).Where(Function(r) Not String.IsNullOrEmpty(r))
                 Dim fields As String() = record.Split(","c)
-                Dim trade As DataRow = PlainRows("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", fields(0)).Rows.Cast(Of DataRow).FirstOrDefault()
+                Dim trade As DataRow = PlainRows("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", fields(0)).Rows.Cast(Of DataRow).FirstOrDefault(AddressOf Unsettled)
                 If trade Is Nothing Then
                     RecActNotSettle += 1
                     Continue For
@@ -514,6 +515,7 @@ Namespace Services
                 values("PaymentRef") = PayRef
                 values("Remarks") = Remarks
                 values("TrnRemark") = Remarks
+                values("KeyInBy") = SignedInUser()
                 values("KeyInDate") = Date.Now
                 For Each listing As DataTable In {New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.v_BoAAASettlementTrnReversalDataTable, New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.pBoAAASettTranDataTable,
                                                   New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.BoAAASettlementTrnDataTable, New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable}
@@ -521,7 +523,7 @@ Namespace Services
                 Next
                 If Store.Find("qEventTrxID", "BoAAAPositionTrn", "qEventTrxID", fields(0)) IsNot Nothing Then Upsert("BoAAAPositionTrn", 1, "qEventTrxID", fields(0), "qSettleID", values("qSettleID"), "SettFlag", "1")
                 If Store.Find("qEventTrxID", "pBoAAAPositionTranSettMasterDetailSelect", "qEventTrxID", fields(0)) IsNot Nothing Then Upsert("pBoAAAPositionTranSettMasterDetailSelect", 1, "qEventTrxID", fields(0), "SettleID", values("qSettleID"))
-                Delete("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", fields(0))
+                Upsert("pv_BoAAAPositionTrnSelectUnSettleTrn", 1, "qEventTrxID", fields(0), "qSettleID", values("qSettleID"), "SettFlag", "1")
                 RecActSettle += 1
             Next
         End Sub

@@ -113,10 +113,24 @@ Namespace Services
         End Function
 
         Public Function GenAccountMov(ByVal g_CurrentCompanyID As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal Fund As String, ByVal GLCode As String, ByVal arg5 As Integer, ByVal arg6 As String) As DsProGenBo.sp_GenAccountMovementDataTable Implements IRadarPortFolioService.GenAccountMov
-            ' The fund's movements on the ledger account asked (a bank's account: fund prefix, currency and bank GL),
-            ' dated from the start date to the end date.
+            ' The fund's movements on the ledger account asked (a bank's account: fund prefix, currency and bank GL):
+            ' first its balance on the start date (the day before the range the screen shows), an "Open Balance" row
+            ' summing the movements up to it (where there are any), then the movements after it up to the end date.
             Dim result As DsProGenBo.sp_GenAccountMovementDataTable = ListRows(New DsProGenBo.sp_GenAccountMovementDataTable, "qFundCode", KeyOrAll(Fund), "GLCode", GLCode)
-            For Each row As DataRow In result.Select().Where(Function(r) Not InRange(r, "TrnDate", StartDate, EndDate))
+            Dim before As DataRow() = result.Select().Where(Function(r) InRange(r, "TrnDate", Date.MinValue, StartDate)).ToArray()
+            If before.Length > 0 Then
+                Dim balance As Decimal = before.Sum(Function(r) CDec(Num(r("AmountDR")) + Num(r("AmountCR"))))
+                Dim opening As DataRow = result.NewRow()
+                opening.ItemArray = before(0).ItemArray
+                opening("TranID") = ""
+                opening("TrnDate") = StartDate.Date
+                opening("TranDesc") = "Open Balance"
+                opening("AmountDR") = Math.Max(balance, 0D)
+                opening("AmountCR") = Math.Min(balance, 0D)
+                opening("KeyInDate") = StartDate.Date
+                result.Rows.InsertAt(opening, 0)
+            End If
+            For Each row As DataRow In before.Concat(result.Select().Where(Function(r) Not InRange(r, "TrnDate", Date.MinValue, EndDate)))
                 row.Delete()
             Next
             result.AcceptChanges()
@@ -364,9 +378,9 @@ Namespace Services
         End Function
 
         Public Function GetSettlementView(ByVal ProductType As String, ByVal SettleDate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementView
-            ' The settlements not reversed (of every fund for ALLFUNDS).
+            ' The settlements not reversed (of every fund for ALLFUNDS) settled on or before the settlement date given.
             Dim result As DsProGenBo.v_BoAAASettlementTrnReversalDataTable = ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(If(FundCode = "ALLFUNDS", "", FundCode)), "qStockCode", KeyOrAll(StockCode))
-            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(AddressOf Reversed).ToArray()
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(Function(r) Reversed(r) OrElse Not InRange(r, "SettleDate", Date.MinValue, SettleDate)).ToArray()
                 row.Delete()
             Next
             result.AcceptChanges()
@@ -430,8 +444,10 @@ Namespace Services
         End Function
 
         Public Function GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag(ByVal SettleDate As Date, ByVal ProductType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal BrokerCode As String) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements IRadarPortFolioService.GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag
-            ' The view's own columns only: the screen adds its selection and settlement columns itself.
-            Return Filtered(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(If(FundCode = "ALLFUNDS", "", FundCode)), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(BrokerCode))
+            ' The trades not settled (Unsettled), with the view's own columns only: the screen adds its selection and
+            ' settlement columns itself.
+            Dim filter As Object() = {"qProductType", KeyOrAll(ProductType), "qFundCode", KeyOrAll(If(FundCode = "ALLFUNDS", "", FundCode)), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(BrokerCode)}
+            Return RowsWhere(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, Function(r) Unsettled(r) AndAlso Matches(r, filter))
         End Function
 
         Public Function GetUOBKHSIFlag(ByVal qFundCode As String) As DsProGenFo.SELDALIX_MstClient_GetSIDataTable Implements IRadarPortFolioService.GetUOBKHSIFlag
@@ -593,11 +609,11 @@ Namespace Services
 
         Public Sub SettReverse(ByVal qSettleID As String, ByVal ReversalDate As Date, ByVal RevDate As Date, ByVal qTrnCode As String) Implements IRadarPortFolioService.SettReverse
             ' The settlement is marked reversed on the reversal date given (the accounting date when the
-            ' caller gives none), and the transactions it settled are unsettled again.
+            ' caller gives none), and the transactions it settled are unsettled again (listed as unsettled).
             Dim dtReversal As Date = If(ReversalDate > Date.MinValue, ReversalDate, RevDate)
             SetOn(SettlementTables, "qSettleID", qSettleID, "ReversalFlag", 1, "RevDate", dtReversal)
             SetOn({"pBoAAAPositionTranSettMasterDetailSelect"}, "SettleID", qSettleID, "SettleID", "")
-            SetOn({"BoAAAPositionTrn"}, "qSettleID", qSettleID, "qSettleID", "", "SettFlag", "0")
+            SetOn({"BoAAAPositionTrn", "pv_BoAAAPositionTrnSelectUnSettleTrn"}, "qSettleID", qSettleID, "qSettleID", "", "SettFlag", "0")
         End Sub
 
         ''' <summary>The store's tables holding settlements (by qSettleID) that the settlement listings read.</summary>

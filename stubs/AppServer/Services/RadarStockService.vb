@@ -210,10 +210,11 @@ Namespace Services
         End Function
 
         Public Function GetExchangeRateMultiFund(ByVal DT As DataTable, ByVal Sec As String, ByVal BuySell As String, ByVal DtTradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateMultiFund
-            ' Each fund's row gets the rate of the stock's currency to the fund's: 1, as
-            ' UtilityService.GetExchangeRate answers every rate.
+            ' Each fund's row gets the rate UtilityService.GetExchangeRate answers for the fund's currency and the
+            ' stock's on the trade date (what one unit of the fund's currency is worth in the stock's).
+            Dim stockCurrency As String = Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", Sec)
             For Each row As DataRow In DT.Rows
-                If row.RowState <> DataRowState.Deleted Then row("ERate") = 1
+                If row.RowState <> DataRowState.Deleted Then row("ERate") = ExchangeRate(Text(row("FundCurrency")), stockCurrency, DtTradeDate)
             Next
             Return DT
         End Function
@@ -223,10 +224,11 @@ Namespace Services
         End Function
 
         Public Function GetExchangeRateSingleRow(ByVal DT As DataTable, ByVal FundCode As String, ByVal qStockCode As String, ByVal TradeDate As Date) As DataTable Implements IRadarStockService.GetExchangeRateSingleRow
-            ' The stock's rows get the rate of its currency to the fund's: the store keeps no rates,
-            ' so 1, as UtilityService.GetExchangeRate answers.
+            ' The stock's rows get the rate UtilityService.GetExchangeRate answers for the fund's currency and the
+            ' stock's on the trade date.
+            Dim rate As Decimal = ExchangeRate(Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", FundCode), Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", qStockCode), TradeDate)
             For Each row As DataRow In DT.Rows
-                If row.RowState <> DataRowState.Deleted AndAlso Text(row("qStockCode")) = qStockCode Then row("ERate") = 1
+                If row.RowState <> DataRowState.Deleted AndAlso Text(row("qStockCode")) = qStockCode Then row("ERate") = rate
             Next
             Return DT
         End Function

@@ -50,13 +50,8 @@ Namespace Services
             ' screen then shows 1).
             Dim currency As String = Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", CurrencyCode)
             If currency = "" Then currency = CurrencyCode
-            Dim pair As Object() = {"qCommodityCurrID", currency, "qPriceCurrID", Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", FundCode)}
-            Dim rates As dsSDFRateRef.aaAAACurrencyRateSdfDataTable = RowsWhere(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, Function(r) Matches(r, pair) AndAlso InRange(r, "CurrencyDate", Date.MinValue, AccountingDate))
-            Dim latest As DataRow = rates.Rows.Cast(Of DataRow).OrderByDescending(Function(r) CDate(r("CurrencyDate"))).FirstOrDefault()
-            For Each row As DataRow In rates.Rows.Cast(Of DataRow).Where(Function(r) r IsNot latest).ToArray()
-                rates.Rows.Remove(row)
-            Next
-            Return rates
+            Dim latest As DataRow = LatestRate(currency, Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", FundCode), AccountingDate)
+            Return RowsWhere(New dsSDFRateRef.aaAAACurrencyRateSdfDataTable, Function(r) r Is latest)
         End Function
 
         Public Function GetIndexSDF() As dsSDFRateRef.BoAAAIndexSdfDataTable Implements ISDFRateRefService.GetIndexSDF
@@ -64,7 +59,9 @@ Namespace Services
         End Function
 
         Public Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal arg2 As Integer) As Double Implements ISDFRateRefService.GetLastAvailableExchgRateByCurrPriceSource
-            Return 0
+            ' The last stored rate of the settlement currency in the payment currency (ExchangeRate); 0 where none is
+            ' stored (the screen then takes 1). As GetExchgRateByFundStock, it does not tell the FX sources apart.
+            Return ExchangeRate(SettCurr, PayCurr, Date.MaxValue)
         End Function
 
         Public Function GetLastUploadIndexDate(ByVal arg0 As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable Implements ISDFRateRefService.GetLastUploadIndexDate

@@ -343,7 +343,13 @@ Namespace Services
         End Function
 
         Public Function GetUnsettleSBLTrn(ByVal SettleDate As Date) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements ITransactionService.GetUnsettleSBLTrn
-            Return ListRows(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", "SBL")
+            ' The SBL trades not settled (Unsettled).
+            Dim result As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable = ListRows(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", "SBL")
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(Function(r) Not Unsettled(r)).ToArray()
+                row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetXenosSchedulerExceptionCount() As Double Implements ITransactionService.GetXenosSchedulerExceptionCount

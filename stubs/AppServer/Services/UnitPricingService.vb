@@ -233,7 +233,13 @@ Namespace Services
         End Function
 
         Public Function GetUnSettleByFundCode(ByVal ValDate As Date, ByVal qFundCode As String) As DataTable Implements IUnitPricingService.GetUnSettleByFundCode
-            Return PlainRows("pv_BoAAAPositionTrnSelectUnSettleTrn", "qFundCode", qFundCode)
+            ' The fund's trades not settled (Unsettled).
+            Dim result As DataTable = PlainRows("pv_BoAAAPositionTrnSelectUnSettleTrn", "qFundCode", qFundCode)
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(Function(r) Not Unsettled(r)).ToArray()
+                row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUPFundPrices(ByVal qFundCode As String) As DsProGenUp.pBoAAAUPricingTrnGetFundPricesDataTable Implements IUnitPricingService.GetUPFundPrices

@@ -190,7 +190,9 @@ Namespace Services
         End Function
 
         Public Function GetExchangeRate(ByVal rateDate As Date, ByVal fromCurrency As String, ByVal toCurrency As String, ByVal unit As Integer, ByVal rateType As String, ByVal decimalPoint As Integer, Optional ByVal qFundCode As String = "", Optional ByVal qStockCode As String = "", Optional ByVal fxSource As Integer = 0) As Decimal Implements IUtilityService.GetExchangeRate
-            Return 1D
+            ' What one unit of the first currency is worth in the second on the date, from the stored rates
+            ' (ExchangeRate: 1 in its own currency, 0 where no rate of the pair is stored).
+            Return ExchangeRate(fromCurrency, toCurrency, rateDate)
         End Function
 
         Public Function GetAmountByCcyPairExchg(ByVal currencyPair As String, ByVal baseCurrency As String, ByVal amount As Decimal, ByVal rate As Decimal) As Decimal Implements IUtilityService.GetAmountByCcyPairExchg
