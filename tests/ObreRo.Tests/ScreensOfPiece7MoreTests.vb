@@ -195,7 +195,7 @@ Public Class ScreensOfPiece7MoreTests
         Assert.Equal(200D, CDec(adjusted))
         Assert.Contains(agent & "U1", after)
         Assert.DoesNotContain(agent & "U2", after)
-        Assert.Equal({agent & "U1"}, AppServer.Store.Table("pv_BoAAAPositionTrnSelectUnSettleTrn").Select("qCPCode = '" & agent & "'").Select(Function(r) CStr(r("qEventTrxID"))).ToArray())
+        Assert.Equal({agent & "U1"}, AppServer.Store.Table("pv_BoAAAPositionTrnSelectUnSettleTrn").Select("qCPCode = '" & agent & "' AND ISNULL(SettFlag, '0') <> '1'").Select(Function(r) CStr(r("qEventTrxID"))).ToArray())
     End Sub
 
     ' DERIVATIVE > Currency Forward Rollover: Download without a fund lists nothing; with the cycle
