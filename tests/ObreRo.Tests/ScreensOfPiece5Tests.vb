@@ -336,7 +336,7 @@ Public Class ScreensOfPiece5Tests
     End Sub
 
     ' CASH > Bank Book: View lists the fund's movements on the chosen bank account between the dates chosen,
-    ' with the running balance; with no bank account chosen nothing is listed; the bank account look-up
+    ' with the running balance from the balance before them; with no bank account chosen nothing is listed; the bank account look-up
     ' offers the fund's accounts.
     <Fact>
     Public Sub BankBookListsTheMovementsWithARunningBalance()
@@ -360,6 +360,11 @@ Public Class ScreensOfPiece5Tests
                     Dim ids As List(Of String) = ShownIn(view, "TranID")
                     Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
                     Assert.Equal(1200.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0002"), "CalBal")))
+                    ' from Saturday 12 December: the balance on the weekday before (Friday 11: 1,000 + 500) opens it
+                    Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpStartDate").DateTime = New Date(2026, 12, 12)
+                    Press(UC, "btnView")
+                    Assert.Equal({"", "BB5-0002"}, ShownIn(view, "TranID").ToArray())
+                    Assert.Equal({1500.0, 1200.0}, {CDbl(view.GetRowCellValue(0, "CalBal")), CDbl(view.GetRowCellValue(1, "CalBal"))})
 
                     ' the trust account of ledger 110209 (BANKAC09, unless the bank account test has renumbered it)
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbBank").SetMyValue(AppServer.Store.Table("aaAAABankAccountSdf").Select("BankGL = '110209'")(0)("qBankAccNo"))

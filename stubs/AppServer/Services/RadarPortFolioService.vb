@@ -130,7 +130,7 @@ Namespace Services
                 opening("KeyInDate") = StartDate.Date
                 result.Rows.InsertAt(opening, 0)
             End If
-            For Each row As DataRow In before.Concat(result.Select().Where(Function(r) Not InRange(r, "TrnDate", Date.MinValue, EndDate)))
+            For Each row As DataRow In result.Select().Where(Function(r) before.Contains(r) OrElse Not InRange(r, "TrnDate", Date.MinValue, EndDate)).ToArray()
                 row.Delete()
             Next
             result.AcceptChanges()
