@@ -159,14 +159,15 @@ Public Class PortfolioAndTranServiceScreensTests
 
     ' PORTFOLIO > Transaction > Withdrawal Process (CapitalService): a request needs its fund; the
     ' requests put to the grid are uploaded, one of a fund already in process cancelled with a
-    ' warning; the uploaded one then waits for approval and the approval list shows it.
+    ' warning; the uploaded one then waits for approval and the approval list shows it; a batch processed
+    ' takes the stored rate of its settlement currency in its payment currency.
     <Fact>
     Public Sub WithdrawalRequestIsUploadedAndListedForApproval()
         SignIn()
         Dim UC As New ObreRo.UCRPIPAMWithdrawalProcess
         Dim remark As String = "Withdrawal " & DateTime.Now.Ticks.ToString().Substring(10)
         Dim entered As DataTable = Nothing, waiting As DataTable = Nothing
-        Dim saveText As String = Nothing
+        Dim saveText As String = Nothing, rates As Decimal() = Nothing
         OpenTab(UC, "Withdrawal Process",
                 Sub()
                     Press(UC, "btnToGrid")
@@ -184,7 +185,19 @@ Public Class PortfolioAndTranServiceScreensTests
                     Press(UC, "btnNotifApproval")
                     saveText = Find(Of SimpleButton)(UC, "btnSave").Text
                     waiting = CType(Find(Of GridControl)(UC, "gcCapital").DataSource, DataTable)
+
+                    ' Processing batch WDB0001 paid in MYR for USD takes the stored USD/MYR rate.
+                    WhenShown(Of ObreRo.FormCYDATRAWithdrawalProcess)(Sub(f)
+                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbPayCurr").SetMyValue("MYR")
+                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbSettCurr").SetMyValue("USD")
+                                                                         rates = {"ceCounterRate", "ceBankRate", "ceClientRate"}.Select(Function(n) CDec(Find(Of CalcEdit)(f, n).EditValue)).ToArray()
+                                                                         f.Close()
+                                                                     End Sub)
+                    Find(Of DevExpress.XtraTab.XtraTabControl)(UC, "XtraTabControl1").SelectedTabPage = Find(Of DevExpress.XtraTab.XtraTabPage)(UC, "XtraTabPage2")
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbEnquiryBatch").SetMyValue("WDB0001")
+                    Press(UC, "btnFRXMYR")
                 End Sub)
+        Assert.Equal({1.25D, 1.25D, 1.25D}, rates)
         Assert.Equal(FendarenMultilingual.Class_EN_US.Str_ValidateFail, Messages(0))
         Assert.Contains("System cancelled 1 requests." & vbCrLf & "User may continue to upload the others.", Messages)
         Assert.Contains("1 " & FendarenMultilingual.Class_EN_US.Str_RecordSaved, Messages)
