@@ -145,20 +145,21 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal("admin", CStr(saved(0)("KeyInBy")))
     End Sub
 
-    ' EQUITY > Order: the broker columns are headed with the user's favourite brokers; by fund manager
-    ' MANAGE01 the manager's funds are listed, and 2,000 units of 5347 at 13 keyed for FUND01 with
-    ' the first broker are saved as the fund's order.
+    ' EQUITY > Order: the broker columns are headed with the user's favourite brokers; by fund managers
+    ' MANAGE01 and MANAGE02 the managers' funds are listed, each with the rate of its currency in the
+    ' stock's, and 2,000 units of 5347 at 13 keyed for FUND01 with the first broker are saved as the
+    ' fund's order.
     <Fact>
     Public Sub OrderScreenHeadsItsBrokerColumnsWithTheUsersFavouriteBrokersAndSavesAManagersOrder()
         SignIn()
         Dim before As String() = AppServer.Store.Table("FoEqtPositionTrn").Select().Select(Function(r) Convert.ToString(r("qStkTrnID"))).ToArray()
-        Dim funds As List(Of String) = Nothing
+        Dim funds As List(Of String) = Nothing, rates As Decimal() = Nothing
         Dim screen As New UcRSOrderMultiFund
         OpenTab(screen, "Order", Sub()
                                      Dim grid As GridView = View(screen, "GridStockMain")
                                      Assert.Equal("BRK01", grid.Columns("Broker1").Caption)
                                      Assert.Equal("TRU01", grid.Columns("Broker5").Caption)
-                                     Find(Of CheckedComboBoxEdit)(screen, "ChkCmbMng").EditValue = "'MANAGE01'"
+                                     Find(Of CheckedComboBoxEdit)(screen, "ChkCmbMng").EditValue = "'MANAGE01', 'MANAGE02'"
                                      funds = ListedIn(Find(Of GridControl)(screen, "GridStockMain"), "qFundCode")
                                      Find(Of ComboBoxEdit)(screen, "CmbBuySell").SelectedIndex = 0
                                      Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbExchange").SetMyValue("KLSE")
@@ -166,6 +167,8 @@ Public Class ScreensOfPiece4Tests
                                      Dim security As LookUpEdit = Find(Of LookUpEdit)(screen, "CmbSec")
                                      security.ShowPopup()
                                      security.ClosePopup()
+                                     ' each fund's rate of its currency in the stock's (MYR): the USD fund FUND03 at the stored USD/MYR 1.25
+                                     rates = funds.Select(Function(f) CDec(grid.GetRowCellValue(FindRow(grid, "qFundCode", f), "ERate"))).ToArray()
                                      Find(Of TextEdit)(screen, "TxtPrice").Text = "13"
                                      grid.SetRowCellValue(FindRow(grid, "qFundCode", "FUND01"), "Broker1", 2000)
                                      Press(screen, "BtnRsSave")
@@ -176,7 +179,8 @@ Public Class ScreensOfPiece4Tests
         For Each row As DataRow In saved
             row.Table.Rows.Remove(row)
         Next
-        Assert.Equal({"FUND01", "FUND02"}, funds)
+        Assert.Equal({"FUND01", "FUND02", "FUND03", "FUND04"}, funds)
+        Assert.Equal({1D, 1D, 1.25D, 1D}, rates)
         Assert.Equal({Class_EN_US.Str_SuccessfullySaved_Order}, Messages.ToArray())
         Assert.Equal({"FUND01/5347/SP/2000/13/BRK01/MANAGE01"}, orders)
     End Sub
