@@ -115,13 +115,15 @@ Public Class ServerOperationsATests
         Assert.Equal("Forward close amended", AppServer.Store.Table("BoAAAPositionTrn").Select("qEventTrxID = '" & group & "'")(0)("Remarks"))
     End Sub
 
-    ' PORTFOLIO > Cash Deal Entry Screen, cash between accounts (BA): the placement saved with its BA number and
-    ' amount paid reaches the server as a cash event of its own (HP) carrying them.
+    ' PORTFOLIO > Cash Deal Entry Screen, banker's acceptance (BA): the placement saved with its BA number and
+    ' amount paid reaches the server as a cash event of its own (HP) carrying them; Sell BA lists it among the
+    ' fund's acceptances bought that day and, sold, books the sale and leaves the list.
     <Fact>
     Public Sub CashBetweenAccountsPlacementIsBookedWithItsBaNumber()
         SignIn()
         Dim uc As New UCRCBoCashDealEntry
         Dim baNumber As String = UniqueCode("BA"), remark As String = UniqueCode("BA placement ")
+        Dim listed As List(Of String) = Nothing, figures As String() = Nothing, afterSale As List(Of String) = Nothing
         OpenTab(uc, "Placement Entry",
                 Sub()
                     Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
@@ -139,12 +141,39 @@ Public Class ServerOperationsATests
                     Find(Of DevExpress.XtraEditors.TextEdit)(uc, "tePaidAmount").Text = "498500"
                     Find(Of RichTextBox)(uc, "rtbRemarks").Text = remark
                     Press(uc, "btnSave")
+
+                    ' Sold 10 days on at a discount rate of 3%: 20 days before maturity.
+                    WhenShown(Of FormRPCashBAListing)(Sub(f)
+                                                          Dim grid As GridControl = Find(Of GridControl)(f, "gcCshTrn")
+                                                          Dim view As Views.Grid.GridView = ViewOf(f, "gcCshTrn")
+                                                          Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND01")
+                                                          Press(f, "btnList")
+                                                          listed = ListedIn(grid, "ParcelID")
+                                                          view.FocusedRowHandle = listed.IndexOf(baNumber)
+                                                          view.SelectRow(view.FocusedRowHandle)
+                                                          Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbFI").SetMyValue("CUST01")
+                                                          Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtValueDate").DateTime = bizDate.AddDays(10)
+                                                          Find(Of DevExpress.XtraEditors.CalcEdit)(f, "calcIntRate").EditValue = 3D
+                                                          figures = {"txtProceed", "txtIntEarned", "txtTrnGain"}.Select(Function(n) Find(Of DevExpress.XtraEditors.TextEdit)(f, n).Text).ToArray()
+                                                          Press(f, "btnSell")
+                                                          afterSale = ListedIn(grid, "ParcelID")
+                                                          f.Close()
+                                                      End Sub)
+                    Press(uc, "btnSellBA")
                 End Sub)
         Dim saved As DataRow() = AppServer.Store.Table("BoCshEventTrn").Select("Remarks = '" & remark & "'")
         Assert.Equal(1, saved.Length)
         Assert.Equal({"HP", "FUND01", "FDP*MYR*CPP5", baNumber}, {"qTrnCode", "qFundCode", "qStockCode", "ParcelID"}.Select(Function(c) Convert.ToString(saved(0)(c))).ToArray())
         Assert.Equal(500000D, CDec(saved(0)("UnitFaceValue")))
         Assert.Equal(498500D, CDec(saved(0)("PaidAmount")))
+        Assert.Contains(baNumber, listed)
+        ' 500,000 less 500,000 x 3% x 20 / 365 (821.92); 500,000 x 3.65% x 10 / 365 earned; 499,178.08 - 500 - 498,500
+        Assert.Equal({"499178.08", "500", "178.08"}, figures)
+        Assert.Contains("Done", Messages)
+        Assert.DoesNotContain(baNumber, afterSale)
+        Dim sale As DataRow = AppServer.Store.Table("BoCshEventTrn").Select("qTrnCode = 'HS' AND ParcelID = '" & baNumber & "'").Single()
+        Assert.Equal({Convert.ToString(saved(0)("qEventTrxID")), "CUST01"}, {Convert.ToString(sale("MasterBuyID")), Convert.ToString(sale("qCPCode"))})
+        Assert.Equal({499178.08, 500.0, 178.08}, {CDbl(sale("SCNetProceed")), CDbl(sale("TranIncome")), CDbl(sale("TranGains"))})
     End Sub
 
 End Class

@@ -303,7 +303,7 @@ Namespace Services
             Dim earned As Double = Math.Round(face / 365 * Num(bought("TranYTM")) * DateDiff(DateInterval.Day, dated("TradeDate"), ValueDate), 2)
             Store.Insert("BoCshEventTrn", "qEventTrxID", NextNo("CSE"), "qTrnCode", "HS", "MasterBuyID", EventTrxID, "ParcelID", bought("ParcelID"), "qFundCode", bought("qFundCode"), "qStockCode", bought("qStockCode"),
                          "qCPCode", FinancialInstitutionCode, "SettCurrency", bought("SettCurrency"), "TradeDate", AccDate.Date, "ValueDate", ValueDate.Date, "MaturityDate", bought("MaturityDate"), "TranYTM", BuyYTM,
-                         "UnitFaceValue", face, "SCNetProceed", proceeds, "TranIncome", earned, "TranGains", proceeds - earned - Num(bought("PaidAmount")), "Remarks", Desc, "KeyInDate", Date.Now)
+                         "UnitFaceValue", face, "SCNetProceed", proceeds, "TranIncome", earned, "TranGains", Math.Round(proceeds - earned - Num(bought("PaidAmount")), 2), "Remarks", Desc, "KeyInDate", Date.Now)
             Return True
         End Function
 
