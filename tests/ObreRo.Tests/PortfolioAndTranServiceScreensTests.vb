@@ -186,7 +186,7 @@ Public Class PortfolioAndTranServiceScreensTests
                     saveText = Find(Of SimpleButton)(UC, "btnSave").Text
                     waiting = CType(Find(Of GridControl)(UC, "gcCapital").DataSource, DataTable)
 
-                    ' Processing batch WDB0001 paid in MYR for USD takes the stored USD/MYR rate.
+                    ' Processing batch WDB0001 paid in MYR for USD takes the last stored USD/MYR rate.
                     WhenShown(Of ObreRo.FormCYDATRAWithdrawalProcess)(Sub(f)
                                                                          Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbPayCurr").SetMyValue("MYR")
                                                                          Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbSettCurr").SetMyValue("USD")
@@ -197,7 +197,9 @@ Public Class PortfolioAndTranServiceScreensTests
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbEnquiryBatch").SetMyValue("WDB0001")
                     Press(UC, "btnFRXMYR")
                 End Sub)
-        Assert.Equal({1.25D, 1.25D, 1.25D}, rates)
+        ' the last stored (1.25 in the sample data, unless a later one was added)
+        Dim lastRate As Decimal = CDec(AppServer.Store.Table("aaAAACurrencyRateSdf").Select("qCommodityCurrID = 'USD' AND qPriceCurrID = 'MYR'", "CurrencyDate DESC")(0)("BuyRate"))
+        Assert.Equal({lastRate, lastRate, lastRate}, rates)
         Assert.Equal(FendarenMultilingual.Class_EN_US.Str_ValidateFail, Messages(0))
         Assert.Contains("System cancelled 1 requests." & vbCrLf & "User may continue to upload the others.", Messages)
         Assert.Contains("1 " & FendarenMultilingual.Class_EN_US.Str_RecordSaved, Messages)
