@@ -145,23 +145,23 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal("admin", CStr(saved(0)("KeyInBy")))
     End Sub
 
-    ' EQUITY > Order: the broker columns are headed with the user's favourite brokers; by fund manager
-    ' MANAGE01 the manager's funds are listed, and 2,000 units of 5347 at 13 keyed for FUND01 with
-    ' the first broker are saved as the fund's order. With the sell-at-loss warning on, a sale at 11
-    ' is warned of (below the funds' average cost of 5347, 507,950 over 44,500 units: 11.41) and
-    ' not saved when the dealer answers No.
+    ' EQUITY > Order: the broker columns are headed with the user's favourite brokers; by fund managers
+    ' MANAGE01 and MANAGE02 the managers' funds are listed, each with the rate of its currency in the
+    ' stock's, and 2,000 units of 5347 at 13 keyed for FUND01 with the first broker are saved as the
+    ' fund's order. With the sell-at-loss warning on, a sale at 11 is warned of (below the funds'
+    ' average cost of 5347, 507,950 over 44,500 units: 11.41) and not saved when the dealer answers No.
     <Fact>
     Public Sub OrderScreenHeadsItsBrokerColumnsWithTheUsersFavouriteBrokersAndSavesAManagersOrder()
         SignIn()
         Dim before As String() = AppServer.Store.Table("FoEqtPositionTrn").Select().Select(Function(r) Convert.ToString(r("qStkTrnID"))).ToArray()
-        Dim funds As List(Of String) = Nothing, sellWarnings As String() = Nothing
+        Dim funds As List(Of String) = Nothing, rates As Decimal() = Nothing, sellWarnings As String() = Nothing
         Dim sellAtLoss As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'RSWarningSellAtLoss'")(0)
         Dim screen As New UcRSOrderMultiFund
         OpenTab(screen, "Order", Sub()
                                      Dim grid As GridView = View(screen, "GridStockMain")
                                      Assert.Equal("BRK01", grid.Columns("Broker1").Caption)
                                      Assert.Equal("TRU01", grid.Columns("Broker5").Caption)
-                                     Find(Of CheckedComboBoxEdit)(screen, "ChkCmbMng").EditValue = "'MANAGE01'"
+                                     Find(Of CheckedComboBoxEdit)(screen, "ChkCmbMng").EditValue = "'MANAGE01', 'MANAGE02'"
                                      funds = ListedIn(Find(Of GridControl)(screen, "GridStockMain"), "qFundCode")
                                      Find(Of ComboBoxEdit)(screen, "CmbBuySell").SelectedIndex = 0
                                      Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbExchange").SetMyValue("KLSE")
@@ -169,6 +169,8 @@ Public Class ScreensOfPiece4Tests
                                      Dim security As LookUpEdit = Find(Of LookUpEdit)(screen, "CmbSec")
                                      security.ShowPopup()
                                      security.ClosePopup()
+                                     ' each fund's rate of its currency in the stock's (MYR): the USD fund FUND03 at the stored USD/MYR 1.25
+                                     rates = funds.Select(Function(f) CDec(grid.GetRowCellValue(FindRow(grid, "qFundCode", f), "ERate"))).ToArray()
                                      Find(Of ComboBoxEdit)(screen, "CmbBuySell").SelectedIndex = 1
                                      Find(Of TextEdit)(screen, "TxtPrice").Text = "11"
                                      sellAtLoss("S_Value") = "True"
@@ -191,7 +193,8 @@ Public Class ScreensOfPiece4Tests
         For Each row As DataRow In saved
             row.Table.Rows.Remove(row)
         Next
-        Assert.Equal({"FUND01", "FUND02"}, funds)
+        Assert.Equal({"FUND01", "FUND02", "FUND03", "FUND04"}, funds)
+        Assert.Equal({1D, 1D, 1.25D, 1D}, rates)
         Assert.Equal({"Selling price are lower then average cost price!" & vbNewLine & "Do you want to continue?"}, sellWarnings)
         Assert.Equal({Class_EN_US.Str_SuccessfullySaved_Order}, Messages.ToArray())
         Assert.Equal({"FUND01/5347/SP/2000/13/BRK01/MANAGE01"}, orders)

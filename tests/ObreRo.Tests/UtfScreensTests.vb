@@ -11,7 +11,7 @@ Public Class UtfScreensTests
     ' UTF > UT Order Confirmation: the report opens on load, with the company, the user and the
     ' signatories as its positional parameters.
     <Fact>
-    Public Sub OrderConfirmationShowsItsReportForTheSignedInUser()
+    Public Sub OrderConfirmationShowsItsReportForTheLastUser()
         SignIn()
         Dim UC As New ObreRo.UcUTOrderConfirmation()
         Dim shown As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
