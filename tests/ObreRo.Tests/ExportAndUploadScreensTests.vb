@@ -203,12 +203,13 @@ Public Class ExportAndUploadScreensTests
 
     ' LOAN > Analysis > Projected Schedule, Project: the chart shows a bar a year for the account's
     ' year-end balance, principal paid and interest paid, each the sum of that year's payments; with no
-    ' account chosen the user is asked for one.
+    ' account chosen the user is asked for one. The loan LOANAP97 shows its payment frequency (M) and
+    ' payment structure (1) as Loan Approval's lists name them.
     <Fact>
     Public Sub ProjectedScheduleChartsEachYearsSumsOfTheAccountsPayments()
         SignIn()
         Dim uc As New UcRLProjectedSchedule
-        Dim bars As String() = Nothing
+        Dim bars As String() = Nothing, terms As String() = Nothing
         Tab(uc, "Projected Schedule",
             Sub()
                 Press(uc, "btnProject")
@@ -217,8 +218,12 @@ Public Class ExportAndUploadScreensTests
                 Press(uc, "btnProject")
                 Dim chart = Find(Of DevExpress.XtraCharts.ChartControl)(uc, "chartProjSchedule")
                 bars = Enumerable.Range(0, 3).SelectMany(Function(i) chart.Series(i).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Select(Function(p) i & ":" & p.Argument & "=" & p.Values(0))).ToArray()
+                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode").SetMyValue("LOANAP97")
+                Press(uc, "btnProject")
+                terms = {"lblPymtFreqInfo", "lblIntCmpdFreqInfo", "lblPymtStructureInfo"}.Select(Function(n) Find(Of Control)(uc, n).Text).ToArray()
             End Sub)
         Assert.Equal({"0:2027=700", "0:2028=0", "1:2027=300", "1:2028=700", "2:2027=27", "2:2028=10.5"}, bars)
+        Assert.Equal({"Monthly", "Monthly", "Fixed Principal"}, terms)
     End Sub
 
     ' ---- helpers ----

@@ -54,8 +54,9 @@ Public Class ScreensOfPiece3BondTests
                                               End Sub)
     End Sub
 
-    ' BOND > Bond WholeSale Transaction: a buy of MGS2030 takes a fund of the user's list into its
-    ' grid (the fund's agent, AGT01, checked for bonds) with the fund's limit, and says nothing.
+    ' BOND > Bond WholeSale Transaction: a buy of MGS2030 takes its price while the grid's row has no fund
+    ' yet (the row's rate reads as a number), then a fund of the user's list into its grid (the fund's
+    ' agent, AGT01, checked for bonds) with the fund's limit, and says nothing.
     <Fact>
     Public Sub BondWholeSaleTransactionFromBondPageAlsoOffersEdit()
         SignIn()
@@ -72,6 +73,7 @@ Public Class ScreensOfPiece3BondTests
                                                          stock.EditValue = "MGS2030"
                                                          GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(stock, {EventArgs.Empty})
                                                          Messages.Clear()
+                                                         Find(Of CalcEdit)(UC, "CalcPrice").Value = 99.5D
                                                          Dim view = ViewOf(UC, "gcBondPurchase")
                                                          view.FocusedRowHandle = 0
                                                          view.SetRowCellValue(0, "qFundCode", "FUND01")

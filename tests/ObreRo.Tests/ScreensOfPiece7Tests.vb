@@ -128,7 +128,9 @@ Public Class ScreensOfPiece7Tests
     End Sub
 
     ' ANALYTIC > Fund Analytics opens; Bond Analytic shows a fund's index benchmark and, refreshed on a
-    ' benchmark, lists the fund's bonds and their holding period returns.
+    ' benchmark, lists the fund's bonds and their holding period returns; a yield spread of 0.5% on
+    ' MGS2030 (3.885% half-yearly to 15 Aug 2030, yield 3.52%) prices it at 4.02% on 14 Dec 2026: 99.5391,
+    ' its 5,000,000 of face then moving by 4,976,955.65 - 5,062,500 = -85,544.35.
     <Fact>
     Public Sub FundAndBondAnalyticsOpen()
         SignIn()
@@ -136,7 +138,7 @@ Public Class ScreensOfPiece7Tests
         OpenTab(fund, "Fund Analytics", Sub() Application.DoEvents())
         Assert.Empty(Messages)
         Dim bond As New ObreRo.UcRPBondAnalytics
-        Dim benchmark As String = Nothing, bonds As List(Of String) = Nothing, returns As DataTable = Nothing
+        Dim benchmark As String = Nothing, bonds As List(Of String) = Nothing, returns As DataTable = Nothing, projected As DataRow = Nothing
         OpenTab(bond, "Bond Analytics", Sub()
                                             Application.DoEvents()
                                             Dim fundCode = Find(Of FendarenControls.FendarenLookUpEdit)(bond, "cmbFundCode")
@@ -149,12 +151,18 @@ Public Class ScreensOfPiece7Tests
                                             Press(bond, "btnRefresh")
                                             bonds = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBondSim"), "qStockCode")
                                             returns = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBHR").DataSource, DataTable)
+                                            Dim sim = ViewOf(bond, "gcBondSim")
+                                            sim.FocusedRowHandle = bonds.IndexOf("MGS2030")
+                                            sim.SetRowCellValue(sim.FocusedRowHandle, "YieldSpread", 0.005)
+                                            projected = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBondSim").DataSource, DataTable).Select("qStockCode = 'MGS2030'")(0)
                                         End Sub)
         Assert.Empty(Messages)
         Assert.Equal("INDEXB02", benchmark)
         Assert.Equal({"MGS2030", "GII2031"}, bonds.ToArray())
         ' 3 months: the two bonds' returns weighted by their share of NAV, annualised.
         Assert.Equal(0.037, CDbl(returns.Select("BHRItems = 'Fund'")(0)("BHRM3")), 3)
+        Assert.Equal(99.5391, CDbl(projected("ProjPrice")), 4)
+        Assert.Equal(-85544.35, CDbl(projected("CleanMVDiff")), 2)
     End Sub
 
     ' PORTFOLIO > GST Client Wizard: New without a client code saves nothing and keeps the wizard

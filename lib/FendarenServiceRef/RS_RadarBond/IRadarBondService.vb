@@ -54,7 +54,7 @@ Namespace RS_RadarBond
         <OperationContract()>
         Function GetReverseRepoREdata(ByVal PlacementDate As Date, ByVal FundCode As String, ByVal Producttype As String) As DsProBndBo.ReverseRepoREListingDataDataTable
         <OperationContract()>
-        Function GetRoundBond(ByVal Allc As Integer) As Double
+        Function GetRoundBond(ByVal Allc As Double) As Double
         <OperationContract()>
         Function GetSettlement4Reversal(ByVal TradeDate As Date, ByVal Step3Fund As String) As DsProGenBo.BoAAASettlementTrnDataTable
         <OperationContract()>

@@ -108,7 +108,7 @@ Namespace RS_RadarBond
             Return Channel.GetReverseRepoREdata(PlacementDate, FundCode, Producttype)
         End Function
 
-        Public Function GetRoundBond(ByVal Allc As Integer) As Double Implements IRadarBondService.GetRoundBond
+        Public Function GetRoundBond(ByVal Allc As Double) As Double Implements IRadarBondService.GetRoundBond
             Return Channel.GetRoundBond(Allc)
         End Function
 

@@ -63,6 +63,9 @@ Namespace Services
             For Each column As String In {"AllocateUnit", "TTLUnit", "MarketValue", "WSCost", "PricetoClient", "YieldtoClient", "Proceed", "AccruedInt", "OtherFees", "Adjustment", "WSProfit", "WSSettledValue", "UnitFaceValue"}
                 If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(New DataColumn(column, GetType(Double)) With {.DefaultValue = 0.0})
             Next
+            ' A row the screen adds before its fund is chosen is at rate 1, as every fund is (FillLimitRoom):
+            ' the wholesale screen reads the focused row's rate as a number on each change.
+            If Not BndTrading.Columns.Contains("ExchangeRate") Then BndTrading.Columns.Add(New DataColumn("ExchangeRate", GetType(Double)) With {.DefaultValue = 1.0})
             AssignVetoandLimitTable(BndTrading, SelStkCode, Mode, Tenor, ImpairDate)
         End Sub
 
@@ -108,8 +111,13 @@ Namespace Services
             Return Filtered(New DsProBndBo.sp_GetBndMstStockViewDataTable, "qStockCode", StockCode)
         End Function
 
+        ''' <summary>The clean price on 100 of face of a bond settled on the date at the yield sent (a fraction:
+        ''' Bond Analytic sends the bond's yield plus the spread asked), as BondPrice works it: the inverse of
+        ''' GetBondYield.</summary>
         Public Function GetBondPrice(ByVal LstBizDate As Date, ByVal MaturityDate As Date, ByVal Frequency As String, ByVal ExcelBasis As String, ByVal Coupon As String, ByVal YieldSpread As String, ByVal arg6 As Boolean, ByVal LstBizDate2 As Date) As Double Implements IRadarBondService.GetBondPrice
-            Return 0
+            Dim perYear As Integer = CInt(Num(Frequency))
+            If perYear <= 0 OrElse perYear > 12 OrElse LstBizDate >= MaturityDate Then Return 0
+            Return BondPrice(LstBizDate, MaturityDate, Num(Coupon), Num(YieldSpread), perYear, CInt(Num(ExcelBasis)))
         End Function
 
         ''' <summary>The yield (a fraction) of a bond bought at the price (per 100 of face) on the value
@@ -260,16 +268,39 @@ Namespace Services
             Return ReverseRepoDeals(PlacementDate, FundCode, Producttype)
         End Function
 
-        Public Function GetRoundBond(ByVal Allc As Integer) As Double Implements IRadarBondService.GetRoundBond
-            Return 0
+        ''' <summary>A parcel's share of the face value spread pro rata (Pro-rate fill) in whole units of face,
+        ''' a half rounded up.</summary>
+        Public Function GetRoundBond(ByVal Allc As Double) As Double Implements IRadarBondService.GetRoundBond
+            Return Math.Round(Allc, 0, MidpointRounding.AwayFromZero)
         End Function
 
         Public Function GetSettlement4Reversal(ByVal TradeDate As Date, ByVal Step3Fund As String) As DsProGenBo.BoAAASettlementTrnDataTable Implements IRadarBondService.GetSettlement4Reversal
             Return Filtered(New DsProGenBo.BoAAASettlementTrnDataTable)
         End Function
 
+        ''' <summary>The yield (a fraction) of a short-term bond priced as a discount instrument, the inverse of
+        ''' the price the screens work out from it (Excel's PRICEDISC, MdlCalculation.GetBndPriceDisc): 100 less
+        ''' the price, per 100, over the years from the value date to maturity.</summary>
         Public Function GetShortTermBndYield(ByVal ValueDate As Date, ByVal MaturityDt As Date, ByVal ExcelBasis As Integer, ByVal PricetoClient As Decimal) As Double Implements IRadarBondService.GetShortTermBndYield
-            Return 0
+            Dim years As Double = YearFraction(ValueDate, MaturityDt, ExcelBasis)
+            If years <= 0 OrElse PricetoClient <= 0 Then Return 0
+            Return (100 - PricetoClient) / 100 / years
+        End Function
+
+        ''' <summary>The years between two dates as Excel's YEARFRAC counts them on the day-count basis: the
+        ''' days over 360 (bases 0, 2, 4) or 365 (3); on basis 1 over 366 where the dates, a year or less
+        ''' apart, span a 29 February (or both fall in one leap year), else 365, and over the average length
+        ''' of the years they run through where they are further apart.</summary>
+        Private Shared Function YearFraction(ByVal fromDate As Date, ByVal toDate As Date, ByVal basis As Integer) As Double
+            Dim days As Double = DayCount(fromDate, toDate, basis)
+            Select Case basis
+                Case 1
+                    If toDate > fromDate.AddYears(1) Then Return days / ((New Date(toDate.Year + 1, 1, 1) - New Date(fromDate.Year, 1, 1)).TotalDays / (toDate.Year - fromDate.Year + 1))
+                    Dim spansLeapDay As Boolean = Enumerable.Range(fromDate.Year, toDate.Year - fromDate.Year + 1).Any(Function(y) Date.IsLeapYear(y) AndAlso New Date(y, 2, 29) >= fromDate AndAlso New Date(y, 2, 29) <= toDate)
+                    Return days / If(spansLeapDay OrElse (fromDate.Year = toDate.Year AndAlso Date.IsLeapYear(fromDate.Year)), 366, 365)
+                Case 3 : Return days / 365
+                Case Else : Return days / 360
+            End Select
         End Function
 
         Public Function GetTop1HoldingbyStock(ByVal StockCode As String) As dsProBndFo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetTop1HoldingbyStock

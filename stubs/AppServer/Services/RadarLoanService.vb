@@ -59,8 +59,11 @@ Namespace Services
             Return Filtered(Table("BoAAAPositionMstHst").Clone())
         End Function
 
+        ''' <summary>The text of a frequency code (D, W, M, Q, SA, A, N) as Loan Approval's frequency lists show
+        ''' it, "" for none.</summary>
         Public Function GetFreqDesc(ByVal arg0 As String) As String Implements IRadarLoanService.GetFreqDesc
-            Return ""
+            Dim index As Integer = GetFreqSelectedIndex(arg0)
+            Return If(index < 0, "", {"Daily", "Weekly", "Monthly", "Quarterly", "Semi Annually", "Annually", "None"}(index))
         End Function
 
         Public Function GetFreqSelectedIndex(ByVal CalcFreq As String) As Integer Implements IRadarLoanService.GetFreqSelectedIndex
@@ -114,8 +117,12 @@ Namespace Services
             Return Filtered(Table("BoAAAPositionTrn").Clone())
         End Function
 
+        ''' <summary>The text of a payment structure code (the place in Loan Approval's payment structure list:
+        ''' 0 None, 1 Fixed Principal, 2 Principal &amp; Interest, 3 Scheduled Principal), "" for none.</summary>
         Public Function GetPymtStructure(ByVal arg0 As String) As String Implements IRadarLoanService.GetPymtStructure
-            Return ""
+            Dim structures As String() = {"None", "Fixed Principal", "Principal & Interest", "Scheduled Principal"}
+            Dim index As Integer
+            Return If(Integer.TryParse(arg0, index) AndAlso index >= 0 AndAlso index < structures.Length, structures(index), "")
         End Function
 
         Public Function GetSecAgentCode(ByVal SecAgentCode As String) As DSProLonBo.BoLonSecAgentSdfDataTable Implements IRadarLoanService.GetSecAgentCode
