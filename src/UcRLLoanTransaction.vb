@@ -521,7 +521,7 @@ Public Class UcRLLoanTransaction
                         dtpNPD.EditValue = .NextPymtDate
                         lblIntPlusDesc.Text = (.IntPlus * 100).ToString("n2") & "%"
                         lblBenchmarkDesc.Text = .qBenchmarkCode
-                        lblIntTypeDesc.Text = FendarenServices.RadarLoanService.GetPymtStructure(.IntType)
+                        lblIntTypeDesc.Text = {MYLanguage.Str_None, MYLanguage.Str_Fixed, MYLanguage.Str_Floating, MYLanguage.Str_Adjustable}(.IntType)
                     End With
                 End If
             End If
