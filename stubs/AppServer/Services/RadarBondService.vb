@@ -287,22 +287,6 @@ Namespace Services
             Return (100 - PricetoClient) / 100 / years
         End Function
 
-        ''' <summary>The years between two dates as Excel's YEARFRAC counts them on the day-count basis: the
-        ''' days over 360 (bases 0, 2, 4) or 365 (3); on basis 1 over 366 where the dates, a year or less
-        ''' apart, span a 29 February (or both fall in one leap year), else 365, and over the average length
-        ''' of the years they run through where they are further apart.</summary>
-        Private Shared Function YearFraction(ByVal fromDate As Date, ByVal toDate As Date, ByVal basis As Integer) As Double
-            Dim days As Double = DayCount(fromDate, toDate, basis)
-            Select Case basis
-                Case 1
-                    If toDate > fromDate.AddYears(1) Then Return days / ((New Date(toDate.Year + 1, 1, 1) - New Date(fromDate.Year, 1, 1)).TotalDays / (toDate.Year - fromDate.Year + 1))
-                    Dim spansLeapDay As Boolean = Enumerable.Range(fromDate.Year, toDate.Year - fromDate.Year + 1).Any(Function(y) Date.IsLeapYear(y) AndAlso New Date(y, 2, 29) >= fromDate AndAlso New Date(y, 2, 29) <= toDate)
-                    Return days / If(spansLeapDay OrElse (fromDate.Year = toDate.Year AndAlso Date.IsLeapYear(fromDate.Year)), 366, 365)
-                Case 3 : Return days / 365
-                Case Else : Return days / 360
-            End Select
-        End Function
-
         Public Function GetTop1HoldingbyStock(ByVal StockCode As String) As dsProBndFo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetTop1HoldingbyStock
             Return Filtered(New dsProBndFo.BoAAAPositionMstHstDataTable, "qStockCode", StockCode)
         End Function
