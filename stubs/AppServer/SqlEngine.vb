@@ -612,7 +612,7 @@ Public Module SqlEngine
     End Function
 
     ''' <summary>The columns and types a typed table of that name in the service references declares (none when there is no such table).</summary>
-    Private Function TypedColumns(ByVal tableName As String) As Dictionary(Of String, Type)
+    Public Function TypedColumns(ByVal tableName As String) As Dictionary(Of String, Type)
         SyncLock s_Typed
             If s_TypedTables Is Nothing Then
                 Dim types As Type()

@@ -6,7 +6,7 @@ Namespace RS_CashService
             Inherits FendarenDataTable(Of BoAAAPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionTrn", "ParcelID", GetType(String), "PayDate", GetType(DateTime), "qBankAccNo", GetType(String), "qCPCode", GetType(String), "qEvtDeclareID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "SCNetProceed", GetType(Int32), "SettCurrency", GetType(String), "TradeDate", GetType(DateTime), "ExchgRateSF", GetType(String), "Remarks", GetType(String), "TranBuyCapital", GetType(Decimal), "TranPrice", GetType(Decimal), "WSPrice", GetType(Decimal), "WSProfit", GetType(Decimal), "WSSettledValue", GetType(Decimal), "qEventTrxID", GetType(String))
+                MyBase.New("BoAAAPositionTrn", "ParcelID", GetType(String), "PayDate", GetType(DateTime), "qBankAccNo", GetType(String), "qCPCode", GetType(String), "qEvtDeclareID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "SCNetProceed", GetType(Decimal), "SettCurrency", GetType(String), "TradeDate", GetType(DateTime), "ExchgRateSF", GetType(String), "Remarks", GetType(String), "TranBuyCapital", GetType(Decimal), "TranPrice", GetType(Decimal), "WSPrice", GetType(Decimal), "WSProfit", GetType(Decimal), "WSSettledValue", GetType(Decimal), "qEventTrxID", GetType(String))
             End Sub
 
             Public Function NewBoAAAPositionTrnRow() As BoAAAPositionTrnRow
@@ -84,11 +84,11 @@ Namespace RS_CashService
                 End Set
             End Property
 
-            Public Property SCNetProceed As Integer
+            Public Property SCNetProceed As Decimal
                 Get
-                    Return GetValue(Of Integer)("SCNetProceed")
+                    Return GetValue(Of Decimal)("SCNetProceed")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("SCNetProceed") = value
                 End Set
             End Property

@@ -32,19 +32,20 @@ Namespace Services
         End Function
 
         Public Function GetLookUpData(ByVal Data As String, ByVal Table As String, Optional ByVal Key As String = "", Optional ByVal Where As String = "", Optional ByVal KeyField As String = "", Optional ByVal OrderBy As String = "") As dsSDFGeneral.GeneralLookUpDataTable Implements IUtilityService.GetLookUpData
-            ' The store keeps no column types: where every field is a column of the store table, a date
-            ' column that a service reference's typed table of that name declares comes back a date,
-            ' as the server's query gives it (the report wizard shows a record's KeyInDate as a date).
-            Dim result As New dsSDFGeneral.GeneralLookUpDataTable
-            Dim fields As String() = If(Data, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
-            Dim typed As Type = GetType(FendarenServiceRef.FendarenServices).Assembly.GetTypes().FirstOrDefault(Function(t) GetType(DataTable).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso Not t.ContainsGenericParameters AndAlso t.GetConstructor(Type.EmptyTypes) IsNot Nothing AndAlso String.Equals(t.Name, Table & "DataTable", StringComparison.OrdinalIgnoreCase))
-            If typed IsNot Nothing AndAlso Store.Table(Table).Columns.Count > 0 AndAlso fields.All(Function(f) Store.Table(Table).Columns.Contains(f)) Then
-                Dim declared As DataTable = CType(Activator.CreateInstance(typed), DataTable)
-                For Each field As String In fields
-                    If Not result.Columns.Contains(field) Then result.Columns.Add(field, If(declared.Columns.Contains(field) AndAlso declared.Columns(field).DataType Is GetType(Date), GetType(Date), Store.Table(Table).Columns(field).DataType))
-                Next
-            End If
-            Return Store.LookUp(result, Data, Table, Key, Where, KeyField, OrderBy)
+            ' The store keeps no column types: each field that is a column of the store table comes back of
+            ' the type a service reference's typed table of that name declares for it, as the server's query
+            ' gives it (a deal's quantity and price as numbers, its trade date as a date).
+            Dim found As dsSDFGeneral.GeneralLookUpDataTable = Store.LookUp(New dsSDFGeneral.GeneralLookUpDataTable, Data, Table, Key, Where, KeyField, OrderBy)
+            Dim declared As Dictionary(Of String, Type) = SqlEngine.TypedColumns(Table)
+            Dim result As dsSDFGeneral.GeneralLookUpDataTable = CType(found.Clone(), dsSDFGeneral.GeneralLookUpDataTable)
+            For Each column As DataColumn In result.Columns
+                If declared.ContainsKey(column.ColumnName) AndAlso Store.Table(Table).Columns.Contains(column.ColumnName) Then column.DataType = declared(column.ColumnName)
+            Next
+            For Each row As DataRow In found.Rows
+                result.Rows.Add(result.Columns.Cast(Of DataColumn).Select(Function(c) ToType(row(c.ColumnName), c.DataType)).ToArray())
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetDynamicData(Optional ByVal sql As String = "") As dsSDFSystem.sp_DynamicSQLDataTable Implements IUtilityService.GetDynamicData
