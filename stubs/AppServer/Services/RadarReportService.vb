@@ -327,14 +327,34 @@ Namespace Services
             Return Rows(New dsSDFGeneral.aaAAARptDataDependencyListDataTable, "qRptName", Replace, "sp_Name", p2)
         End Function
 
+        ''' <summary>
+        ''' Stores the report type with its description, and the report tables it offers (TableName,
+        ''' a|b|c) in place of those it offered before, one row each in aaAAARptTypeTableSDF.
+        ''' </summary>
         Public Sub UpdateRptType(ByVal cmbRptType As String, ByVal txtRptTypeDesc As String, ByVal TableName As String) Implements IRadarReportService.UpdateRptType
+            Upsert("aaAAARptTypeSDF", 1, "qRptType", cmbRptType, "vaDesc", txtRptTypeDesc)
+            Delete("aaAAARptTypeTableSDF", "qRptType", cmbRptType)
+            For Each name As String In If(TableName, "").Split("|"c)
+                Insert("aaAAARptTypeTableSDF", "qRptType", cmbRptType, "TableName", name)
+            Next
         End Sub
 
+        ''' <summary>Removes the report type and the tables it offered.</summary>
         Public Sub DeleteRptType(ByVal cmbRptType As String) Implements IRadarReportService.DeleteRptType
+            Delete("aaAAARptTypeSDF", "qRptType", cmbRptType)
+            Delete("aaAAARptTypeTableSDF", "qRptType", cmbRptType)
         End Sub
 
+        ''' <summary>The tables the report type offers, one row each: the type's Description and the TableName.</summary>
         Public Function GetReportType(ByVal cmbRptType As String) As DataTable Implements IRadarReportService.GetReportType
-            Return New DataTable("GetReportType")
+            Dim result As New DataTable("GetReportType")
+            result.Columns.Add("Description", GetType(String))
+            result.Columns.Add("TableName", GetType(String))
+            For Each row As DataRow In Table("aaAAARptTypeTableSDF").Select().Where(Function(r) Matches(r, {"qRptType", cmbRptType}))
+                result.Rows.Add(Desc("vaDesc", "aaAAARptTypeSDF", "qRptType", cmbRptType), Text(row("TableName")))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         ''' <summary>
