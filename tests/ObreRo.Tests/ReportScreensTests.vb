@@ -150,7 +150,7 @@ Public Class ReportScreensTests
     End Sub
 
     ''' <summary>Lets the window run until the condition holds (an asynchronous call's answer), at most 10 s.</summary>
-    Private Shared Sub WaitUntil(ByVal condition As Func(Of Boolean))
+    Friend Shared Sub WaitUntil(ByVal condition As Func(Of Boolean))
         Dim deadline As Date = Date.Now.AddSeconds(10)
         While Not condition() AndAlso Date.Now < deadline
             Application.DoEvents()
@@ -247,13 +247,14 @@ Public Class ReportScreensTests
     ' REPORT > Report Wizard, user report: a saved report chosen again shows its title, type, source
     ' and chosen fields; a save declined stores nothing; saved with a new title it is stored with the
     ' query built on its fields and reads back; Set Security lists the users, and the editors and
-    ' viewers ticked are stored and shown ticked when it opens again.
+    ' viewers ticked are stored and shown ticked when it opens again. A report type chosen offers its
+    ' tables for a new report.
     <Fact>
     Public Sub ReportWizardSavesAUserReportAndItsSecuritySetting()
         SignIn()
         Dim FormUser As New ObreRo.FormRRURWizard
         Dim restored As String = Nothing, titleAfterNo As String = Nothing, readBack As String = Nothing
-        Dim users As List(Of String) = Nothing, tickedAgain As String = Nothing
+        Dim users As List(Of String) = Nothing, tickedAgain As String = Nothing, tables As String = Nothing
         OpenDialog(FormUser, Sub()
                                  Find(Of DevExpress.XtraEditors.RadioGroup)(FormUser, "RGRptType").EditValue = "UR"
                                  Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(FormUser, "WizUR")
@@ -296,7 +297,13 @@ Public Class ReportScreensTests
                                                                                   tickedAgain = String.Join(",", dt.Select("Edit = True").Select(Function(r) CStr(r("ID")))) & "|" & String.Join(",", dt.Select("View = True").Select(Function(r) CStr(r("ID"))))
                                                                               End Sub)
                                  Press(page, "btnSetSecurity")
+
+                                 ' a report type chosen offers its tables; the one picked lists its fields
+                                 Find(Of FendarenControls.FendarenLookUpEdit)(page, "cmbRptType").SetMyValue("HOLD")
+                                 PickFromList(page, "cmbRptTable", "pRptHoldingBySector")
+                                 tables = String.Join(",", CType(Find(Of FendarenControls.FendarenLookUpEdit)(page, "cmbRptTable").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TableName")))) & "|" & String.Join(",", Find(Of ListBox)(page, "ListOri").Items.Cast(Of Object))
                              End Sub)
+        Assert.Equal("pRptHoldingByFund,pRptHoldingBySector|SectorName,qStockCode,UnitFaceValue", tables)
         Assert.Equal("SBL Parcels||pRptSblParcels|ParcelID,qFundCode,UnitFaceValue", restored)
         Assert.Equal("SBL Parcels", titleAfterNo)
         Assert.Equal("SBL Parcels by Fund|ParcelID,qFundCode,UnitFaceValue", readBack)

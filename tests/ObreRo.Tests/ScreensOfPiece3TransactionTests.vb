@@ -461,6 +461,12 @@ Public Class ScreensOfPiece3TransactionTests
                                                  Assert.Contains("J45CEQT01", ids)
                                                  Assert.Contains("J45CEQT02", ids)
                                                  Assert.Single(listed.Rows.Cast(Of DataRow)(), Function(r) String.Join("|", r("qFundCode"), r("qStockCode"), r("qCPCode"), CDec(r("UnitFaceValue")), CDec(r("TranPrice"))) = "FUND02|5347|BRK01|1000|2.5")
+
+                                                 ' A listed deal double-clicked is loaded for editing with its quantity, price and dates.
+                                                 Dim view = ViewOf(oUC, "GridMst")
+                                                 view.FocusedRowHandle = ShownIn(view, "qEventTrxID").IndexOf("J45CEQT01")
+                                                 DoubleClickGrid(Find(Of GridControl)(oUC, "GridMst"))
+                                                 Assert.Equal("5000|13.2|2026-12-10|2026-12-14", String.Join("|", Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue, Find(Of TextEdit)(oUC, "TxtPrice").EditValue, CDate(Find(Of DateEdit)(oUC, "DtpTradeDate").EditValue).ToString("yyyy-MM-dd"), CDate(Find(Of DateEdit)(oUC, "DtpSettDate").EditValue).ToString("yyyy-MM-dd")))
                                              End Sub)
     End Sub
 

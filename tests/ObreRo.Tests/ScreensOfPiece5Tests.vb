@@ -73,7 +73,9 @@ Public Class ScreensOfPiece5Tests
         Assert.Equal({"MATURITY"}, StoreRows("_RptWidgetUser", "U_ID", "admin").Select(Function(r) CStr(r("qWidgetType"))).ToArray())
     End Sub
     ' REPORT > Settings > Developer > Report Type: the report procedures are listed with the report type
-    ' each belongs to; Cancel lists them all again.
+    ' each belongs to; Cancel lists them all again. A type chosen shows its description and ticks the
+    ' tables it offers; a new type saved with tables ticked shows them when chosen again; deleted, it is
+    ' no longer listed.
     <Fact>
     Public Sub ReportTypeListsTheReportProceduresWithTheirType()
         SignIn()
@@ -87,8 +89,31 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal("CASH", CStr(view.GetRowCellValue(procs.IndexOf("pRptCashMovement"), "Type")))
                     Press(UC, "btnCancel")
                     Assert.Equal(procs.Count, view.RowCount)
+
+                    Dim description = Find(Of DevExpress.XtraEditors.TextEdit)(UC, "txtRptTypeDesc")
+                    Dim ticked = Function() String.Join(",", CType(view.GridControl.DataSource, DataTable).Select("Tag = True", "qProcName").Select(Function(r) CStr(r("qProcName"))))
+                    PickFromList(UC, "cmbRptType", "HOLD", DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
+                    Assert.Equal("Holding Reports", CStr(description.EditValue))
+                    Assert.Equal("pRptHoldingByFund,pRptHoldingBySector", ticked())
+
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbRptType").SetMyValue("RISK")
+                    description.EditValue = "Risk reports"
+                    For Each proc As String In {"pRptHoldingBySector", "pRptDailyCashBalance"}
+                        CType(view.GridControl.DataSource, DataTable).Select("qProcName = '" & proc & "'")(0)("Tag") = True
+                    Next
+                    Press(UC, "btnSave")
+                    ReportScreensTests.WaitUntil(Function() Messages.Count = 1)
+                    PickFromList(UC, "cmbRptType", "HOLD", DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
+                    PickFromList(UC, "cmbRptType", "RISK", DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
+                    Assert.Equal("Risk reports", CStr(description.EditValue))
+                    Assert.Equal("pRptDailyCashBalance,pRptHoldingBySector", ticked())
+
+                    Press(UC, "btnDelete")
+                    ReportScreensTests.WaitUntil(Function() Messages.Count = 2)
+                    PickFromList(UC, "cmbRptType", "HOLD", DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
+                    Assert.Equal({"CASH", "HOLD"}, CType(Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbRptType").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qRptType"))).ToArray())
                 End Sub)
-        Assert.Empty(Messages)
+        Assert.Equal({MainMdl.MYLanguage.Str_Done, MainMdl.MYLanguage.Str_Done}, Messages.ToArray())
     End Sub
     ' SBL > Lending | Borrowing Transaction: Search lists the outstanding SBL parcels of every fund and
     ' security, ZO shown as lent and any other code as borrowed; with the fund left blank Search lists nothing new.
@@ -238,39 +263,55 @@ Public Class ScreensOfPiece5Tests
         Assert.Equal(IO.File.ReadAllBytes("Report/Fund Valuation Sheet.xlsx"), IO.File.ReadAllBytes(IO.Path.Combine(localReports, "Fund Valuation Sheet.xlsx").Replace("\"c, "/"c)))
     End Sub
     ' REPORT > User Report: the user-defined reports are listed under their report type, each type once,
-    ' reports by name within it. Daily Cash Balance, double-clicked, asks for its fund and previews
-    ' the report (its data source's rows for that fund come from the SQL the server answers).
+    ' reports by name within it. Daily Cash Balance, double-clicked, asks for its fund and date and
+    ' previews the fund's cash flows settled by that date (the SQL the server answers); Holdings by
+    ' Sector previews each holding with its stock's market sector.
     <Fact>
     Public Sub UserReportListsTheUserDefinedReportsByTypeAndPreviewsDailyCashBalance()
         SignIn()
-        Dim dialogTitle As String = Nothing, rows As List(Of String) = Nothing
+        Dim dialogTitle As String = Nothing
+        Dim previews As New List(Of List(Of String))
         OpenTab(New UCRRUserReportViewer, "User Defined Report",
                 Sub()
                     Dim treeSdf As TreeView = Find(Of TreeView)(Application.OpenForms.OfType(Of FormRadarPortFolioMain)().Last(), "TreeSDF")
                     Assert.Equal("Cash Reports(Daily Cash Balance),Holding Reports(Holdings by Fund,Holdings by Sector)", Tree(treeSdf.Nodes))
                     Assert.Equal("UDR_HOLD_BYSECTOR", CStr(treeSdf.Nodes(1).Nodes(1).Tag))
-                    WhenShown(Of FormRRAutoParam)(Sub(f)
-                                                      dialogTitle = f.Text
-                                                      Press(f, "btnOK")
-                                                  End Sub)
-                    ' the preview is modal: read and closed once shown
-                    Dim watch As New Timer With {.Interval = 100}
-                    AddHandler watch.Tick, Sub()
-                                               Dim preview As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text = "Print Preview")
-                                               If preview Is Nothing Then Return
-                                               watch.Stop()
-                                               rows = AllControls(preview).OfType(Of DataGridView)().First().Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)))).ToList()
-                                               preview.Close()
-                                           End Sub
-                    watch.Start()
-                    DoubleClickNode(treeSdf, treeSdf.Nodes(0).Nodes(0))
+                    ' the preview is modal: its rows are read and it is closed once shown
+                    Dim preview = Sub(node As TreeNode)
+                                      Dim watch As New Timer With {.Interval = 100}
+                                      AddHandler watch.Tick, Sub()
+                                                                 Dim shown As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text = "Print Preview")
+                                                                 If shown Is Nothing Then Return
+                                                                 watch.Stop()
+                                                                 previews.Add(AllControls(shown).OfType(Of DataGridView)().First().Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)))).ToList())
+                                                                 shown.Close()
+                                                             End Sub
+                                      watch.Start()
+                                      DoubleClickNode(treeSdf, node)
+                                  End Sub
+                    For Each asAt As Date In {#11/27/2026#, #12/15/2026#}
+                        WhenShown(Of FormRRAutoParam)(Sub(f)
+                                                          dialogTitle = f.Text
+                                                          PickFromList(f, "FundCode", "FUND04", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                          Find(Of DevExpress.XtraEditors.DateEdit)(f, "AsAt").DateTime = asAt
+                                                          Press(f, "btnOK")
+                                                      End Sub)
+                        preview(treeSdf.Nodes(0).Nodes(0))
+                    Next
+                    preview(treeSdf.Nodes(1).Nodes(1))
                 End Sub)
         Assert.Empty(Messages)
         Assert.Equal("Daily Cash Balance", dialogTitle)
-        ' the title, then the data source's columns and its rows: the cash flows of the fund chosen
-        Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC"}, rows.Take(2).ToArray())
-        Assert.Equal(AppServer.Store.Table("aaAAACashFlowTrn").Select("qFundCode = 'FUND01'").Select(Function(r) "FUND01|" & Convert.ToString(r("StockCurrency")) & "|" & Convert.ToString(r("AmountSC"))).OrderBy(Function(r) r), rows.Skip(2).OrderBy(Function(r) r))
+        ' the title, then the data source's columns and its rows: FUND04's coupon of 3,000 received on
+        ' 25/11/2026, and its fee of 500 paid on 30/11/2026 once that date is reached
+        Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC", "FUND04|MYR|3000"}, previews(0).ToArray())
+        Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC", "FUND04|MYR|3000", "FUND04|MYR|-500"}, previews(1).ToArray())
+        ' each holding's stock named with its sector: Maybank a financial, Tenaga a utility
+        Assert.Equal("SectorName|qStockCode|UnitFaceValue", previews(2)(1))
+        Assert.Contains(previews(2), Function(r) r.StartsWith("Financial services|1155|"))
+        Assert.Contains(previews(2), Function(r) r.StartsWith("Utilities|5347|"))
     End Sub
+
     ' COMPLIANCE > Breach Approval: Browse lists the breaches of the chosen product type on the chosen
     ' trade date; another product type or another date lists none of them.
     <Fact>
