@@ -6,7 +6,7 @@ Namespace RS_SDFTran
             Inherits FendarenDataTable(Of aaAAASecuritySdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAASecuritySdf", "StockName", GetType(String), "StockCurrency", GetType(String), "Description", GetType(String), "IssuedSize", GetType(Double), "qIssuerCode", GetType(String), "qCountryID", GetType(String), "ISINCode", GetType(String), "qKLSESector", GetType(Int32), "qIntSector", GetType(Int32), "ValMethod", GetType(String), "qStockCode", GetType(String), "qEqtLink", GetType(String), "qBndLink", GetType(String), "qCshLink", GetType(String), "qDerLink", GetType(String), "qUTFLink", GetType(String), "qAssetClass", GetType(String), "ComplianceAssetClass", GetType(String), "qCommAssetClass", GetType(String), "qProductType", GetType(String), "qAssetAccType", GetType(String), "Inactive", GetType(Int32), "StockCycle", GetType(Int32), "LowCostMV", GetType(Int32), "ListedFlag", GetType(Int32), "IslamicFlag", GetType(Int32), "KeyInDate", GetType(DateTime), "KeyInBy", GetType(String), "RebatableFlag", GetType(Boolean), "RebateFeeRate", GetType(Decimal), "IDSource", GetType(Int32))
+                MyBase.New("aaAAASecuritySdf", "StockName", GetType(String), "StockCurrency", GetType(String), "Description", GetType(String), "IssuedSize", GetType(Double), "qIssuerCode", GetType(String), "qCountryID", GetType(String), "ISINCode", GetType(String), "qKLSESector", GetType(String), "qIntSector", GetType(Int32), "ValMethod", GetType(String), "qStockCode", GetType(String), "qEqtLink", GetType(String), "qBndLink", GetType(String), "qCshLink", GetType(String), "qDerLink", GetType(String), "qUTFLink", GetType(String), "qAssetClass", GetType(String), "ComplianceAssetClass", GetType(String), "qCommAssetClass", GetType(String), "qProductType", GetType(String), "qAssetAccType", GetType(String), "Inactive", GetType(Int32), "StockCycle", GetType(Int32), "LowCostMV", GetType(Int32), "ListedFlag", GetType(Int32), "IslamicFlag", GetType(Int32), "KeyInDate", GetType(DateTime), "KeyInBy", GetType(String), "RebatableFlag", GetType(Boolean), "RebateFeeRate", GetType(Decimal), "IDSource", GetType(Int32))
             End Sub
 
             Public Function NewaaAAASecuritySdfRow() As aaAAASecuritySdfRow
@@ -264,11 +264,11 @@ Namespace RS_SDFTran
                 End Set
             End Property
 
-            Public Property qKLSESector As Integer
+            Public Property qKLSESector As String
                 Get
-                    Return GetValue(Of Integer)("qKLSESector")
+                    Return GetValue(Of String)("qKLSESector")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As String)
                     Me("qKLSESector") = value
                 End Set
             End Property
