@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of _ReportWizardTreeRow)
 
             Public Sub New()
-                MyBase.New("_ReportWizardTree", "AWT_ID", GetType(Int32), "AWT_AWT_ID", GetType(Int32), "AWT_AW_ID", GetType(Int32), "AWT_Title", GetType(String), "AWT_Icon", GetType(Int32), "AWT_ToolTip", GetType(String))
+                MyBase.New("_ReportWizardTree", "AWT_ID", GetType(Int32), "AWT_AWT_ID", GetType(Int32), "AWT_AW_ID", GetType(String), "AWT_Title", GetType(String), "AWT_Icon", GetType(Int32), "AWT_ToolTip", GetType(String))
             End Sub
 
             Public Function New_ReportWizardTreeRow() As _ReportWizardTreeRow

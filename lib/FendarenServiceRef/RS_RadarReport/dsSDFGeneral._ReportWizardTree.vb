@@ -6,7 +6,7 @@ Namespace RS_RadarReport
             Inherits FendarenDataTable(Of _ReportWizardTreeRow)
 
             Public Sub New()
-                MyBase.New("_ReportWizardTree", "AWT_AWT_ID", GetType(String), "AWT_AW_ID", GetType(Int32), "AWT_ID", GetType(Int32), "AWT_Icon", GetType(Int32), "AWT_Title", GetType(String), "AWT_ToolTip", GetType(String))
+                MyBase.New("_ReportWizardTree", "AWT_AWT_ID", GetType(String), "AWT_AW_ID", GetType(String), "AWT_ID", GetType(Int32), "AWT_Icon", GetType(Int32), "AWT_Title", GetType(String), "AWT_ToolTip", GetType(String))
             End Sub
 
             Public Function New_ReportWizardTreeRow() As _ReportWizardTreeRow
@@ -30,11 +30,11 @@ Namespace RS_RadarReport
                 End Set
             End Property
 
-            Public Property AWT_AW_ID As Integer
+            Public Property AWT_AW_ID As String
                 Get
-                    Return GetValue(Of Integer)("AWT_AW_ID")
+                    Return GetValue(Of String)("AWT_AW_ID")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As String)
                     Me("AWT_AW_ID") = value
                 End Set
             End Property
