@@ -46,7 +46,7 @@ Public Class ExportAndUploadScreensTests
         Dim stillOpen As Boolean
         OpenDialog(frmRadarStockDealingInstruction,
                    Sub()
-                       Find(Of FendarenControls.FendarenLookUpEdit)(frmRadarStockDealingInstruction, "CmbManagerCode").SetMyValue("MGR01")
+                       Find(Of FendarenControls.FendarenLookUpEdit)(frmRadarStockDealingInstruction, "CmbManagerCode").SetMyValue("MANAGE01")
                        Press(frmRadarStockDealingInstruction, "BtnSend")
                        stillOpen = frmRadarStockDealingInstruction.Visible
                        Find(Of FendarenControls.FendarenLookUpEdit)(frmRadarStockDealingInstruction, "CmbCounterParty").SetMyValue("BRK01")
@@ -60,7 +60,7 @@ Public Class ExportAndUploadScreensTests
         Dim sReport As String = PdfText(Attachment(mail, "DealingInstruction.pdf"))
         Assert.Contains("(Report: CrDealingInstruction)", sReport)
         Assert.Contains("= BRK01)", sReport)
-        Assert.Contains("= MGR01)", sReport)
+        Assert.Contains("= MANAGE01)", sReport)
         Assert.Contains("= admin)", sReport)
     End Sub
 
@@ -150,7 +150,7 @@ Public Class ExportAndUploadScreensTests
                 Sub()
                     Press(UcRSOrderData, "BtnToBloomberg")
                     Assert.Equal({"No Record To Export"}, Messages.ToArray())
-                    Find(Of Control)(UcRSOrderData, "CmbStock").Text = "BBGX01"
+                    Find(Of Control)(UcRSOrderData, "CmbStock").Text = "6888"
                     ChooseFile(path)
                     Press(UcRSOrderData, "BtnToBloomberg")
                 End Sub)
@@ -159,7 +159,7 @@ Public Class ExportAndUploadScreensTests
         End Try
         Using book As New XLWorkbook(path)
             Dim rows = book.Worksheet(1).RowsUsed().Select(Function(r) String.Join(" ", r.Cells(1, 4).Select(Function(c) c.GetString()))).ToArray()
-            Assert.Equal({"qFundCode qStockCode OrderQty OrderPrice", "FUND01 BBGX01 12000 4.15", "FUND02 BBGX01 8000 4.2"}, rows)
+            Assert.Equal({"qFundCode qStockCode OrderQty OrderPrice", "FUND01 6888 12000 4.15", "FUND02 6888 8000 4.2"}, rows)
         End Using
         IO.File.Delete(path)
     End Sub

@@ -102,21 +102,21 @@ Public Class RepoAndBondTranScreensTests
         Dim _uc As New ObreRo.UCRCBoReverseRepoList
         Dim thresholds As List(Of String) = Nothing, frozen As List(Of String) = Nothing, listed As String() = Nothing, margins As List(Of String) = Nothing, marginsLeft As List(Of String) = Nothing
         OpenTab(_uc, "Reverse Repo Screen", Sub()
-                                                ' A repo on FUND06's two bonds, booked as the screen books it (threshold 5 %).
-                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND06")
+                                                ' A repo on FUND02's two bonds, booked as the screen books it (threshold 5 %).
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND02")
                                                 Dim view = CType(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcRR").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                 view.SetRowCellValue(0, "sendFreezeUnit", 1000000D)
                                                 view.SetRowCellValue(1, "sendFreezeUnit", 400000D)
                                                 Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbCurrency").SetMyValue("MYR")
                                                 Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFI").SetMyValue("RRFI01")
-                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbSourceBankAcc").SetMyValue("RRACC0601")
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbSourceBankAcc").SetMyValue("BANKAC02")
                                                 Find(Of DevExpress.XtraEditors.CalcEdit)(_uc, "ceAmount").Value = 1000000D
                                                 Find(Of DevExpress.XtraEditors.CalcEdit)(_uc, "ceRate").Value = 3.2D
                                                 Answers.Enqueue(DialogResult.OK)
                                                 Press(_uc, "btnSave")
                                                 ' Threshold control: the deal's threshold raised to 7.5 % and listed again.
                                                 WhenShown(Of ObreRo.FormRPReverseRepoThreshold)(Sub(f)
-                                                                                                    Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND06")
+                                                                                                    Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND02")
                                                                                                     Press(f, "btnRefresh")
                                                                                                     Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcRecord")
                                                                                                     Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -128,7 +128,7 @@ Public Class RepoAndBondTranScreensTests
                                                 Press(_uc, "btnThreshold")
                                                 ' Freeze control: the first bond's frozen units cut to 800,000, the second one released.
                                                 WhenShown(Of ObreRo.FormRPReverseRepoFreezeEdit)(Sub(f)
-                                                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND06")
+                                                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND02")
                                                                                                      Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcRR")
                                                                                                      Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                                                                      gv.SetRowCellValue(0, "FreezeUnit", 800000D)
@@ -142,7 +142,7 @@ Public Class RepoAndBondTranScreensTests
                                                 ' as the deal's margins; the deal is reversed and no longer listed.
                                                 WhenShown(Of ObreRo.FormRPReverseRepoListing)(Sub(f)
                                                                                                   Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode")
-                                                                                                  fund.SetMyValue("FUND06")
+                                                                                                  fund.SetMyValue("FUND02")
                                                                                                   Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcRecord")
                                                                                                   listed = {ListedIn(grid, "qCPCode")(0), CStr(CDbl(ListedIn(grid, "Threshold")(0))), CStr(CDbl(ListedIn(grid, "TotalCollateralValue")(0)))}
                                                                                                   Press(f, "btnTopUp")
@@ -164,7 +164,7 @@ Public Class RepoAndBondTranScreensTests
                                                                                                   Answers.Enqueue(DialogResult.No)
                                                                                                   Press(f, "btnReverse")
                                                                                                   fund.SetMyValue("")
-                                                                                                  fund.SetMyValue("FUND06")
+                                                                                                  fund.SetMyValue("FUND02")
                                                                                               End Sub)
                                                 Press(_uc, "btnEdit")
                                             End Sub)
@@ -178,7 +178,7 @@ Public Class RepoAndBondTranScreensTests
         Dim expected As String() = {"Are you sure to Save the record?", "Reverse Repo Event Done.", "Done", Nothing, "Freeze Control Event Done.", "Please insert Margin Call value.",
                                     "Confirm the transaction?", "Done", "Confirm the transaction?", "Done", "Reverse the focused record?", "Reverse Done!", Nothing, "Done!"}
         Assert.Equal(expected, Messages.Take(14).Select(Function(m, i) If(expected(i) Is Nothing, Nothing, m)).ToArray())
-        Assert.StartsWith("There are no any records with REPO - FUND06 - ", Messages(14))
+        Assert.StartsWith("There are no any records with REPO - FUND02 - ", Messages(14))
         Assert.Equal(15, Messages.Count)
     End Sub
 

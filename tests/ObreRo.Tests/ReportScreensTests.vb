@@ -33,7 +33,7 @@ Public Class ReportScreensTests
     ' Detail: each button's report id finds its wizard record, whose parameters the dialog asks for;
     ' the values entered go to the report shown, its layout the one in the program's report folder.
     <Theory>
-    <InlineData("crRSBrokerConfirmationAllTran_ByManager", "@DateTo", "@ManagerCode", "MGR01")>
+    <InlineData("crRSBrokerConfirmationAllTran_ByManager", "@DateTo", "@ManagerCode", "MANAGE01")>
     <InlineData("CrBoAAAPositionTrn(SBL)", "@DateTo", "@FundCode", "FUND02")>
     <InlineData("crUPPublishPriceDetail", "@PriceDate", "@FundCode", "FUND01")>
     Public Sub PreviewButtonShowsItsReportWithTheParametersEntered(ByVal rptId As String, ByVal dateParam As String, ByVal textParam As String, ByVal textValue As String)

@@ -213,7 +213,7 @@ Public Class ScreensOfPiece10Tests
     Public Sub InstructionCancelMarksAPendingInstructionCancelled()
         SignIn()
         Dim id As String = "INS7" & Guid.NewGuid().ToString("N").Substring(0, 5)
-        AppServer.Store.Insert("FoAAAInstructionTrn", "qInstructionID", id, "qRepresentativeID", "admin", "qFundCode", "FUND01", "qTrnCode", "BS", "qStockCode", "1155", "qProductType", "EQT", "Status", "PENDING", "Created_User", "admin", "Unit", 1000D, "qCPCode", "CP001")
+        AppServer.Store.Insert("FoAAAInstructionTrn", "qInstructionID", id, "qRepresentativeID", "admin", "qFundCode", "FUND01", "qTrnCode", "BS", "qStockCode", "1155", "qProductType", "EQT", "Status", "PENDING", "Created_User", "admin", "Unit", 1000D, "qCPCode", "BRK01")
         Dim myUc As New UCInstruction
         Dim refused As String() = Nothing, shownStatus As String = Nothing
         OpenTab(myUc, "Instruction", Sub()

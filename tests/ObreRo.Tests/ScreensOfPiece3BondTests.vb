@@ -54,14 +54,16 @@ Public Class ScreensOfPiece3BondTests
                                               End Sub)
     End Sub
 
-    ' BOND > Bond WholeSale Transaction: a buy of MGS2030 takes a fund of the user's list into its
-    ' grid (the fund's agent, AGT01, checked for bonds) with the fund's limit, and says nothing.
+    ' BOND > Bond WholeSale Transaction: a buy of MGS2030 refuses FUND03, whose agent AGT02 is vetoed
+    ' for bonds, and takes a fund of the user's list into its grid (the fund's agent, AGT01, checked
+    ' for bonds) with the fund's limit, and says nothing.
     <Fact>
     Public Sub BondWholeSaleTransactionFromBondPageAlsoOffersEdit()
         SignIn()
         Dim UC As New UcRBBondTransactionRetailnWS
         UC.Flag = True
         Dim fundShown As String = Nothing, limit As Object = Nothing, messagesSeen As String() = Nothing
+        Dim vetoed As String() = Nothing, vetoedFundLeft As String = Nothing
         OpenTabCheckingLoad(UC, "Bond Transaction WholeSale Screen", Sub()
                                                          Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                          Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
@@ -74,11 +76,18 @@ Public Class ScreensOfPiece3BondTests
                                                          Messages.Clear()
                                                          Dim view = ViewOf(UC, "gcBondPurchase")
                                                          view.FocusedRowHandle = 0
+                                                         view.SetRowCellValue(0, "qFundCode", "FUND03")
+                                                         vetoed = Messages.ToArray()
+                                                         vetoedFundLeft = CStr(view.GetRowCellValue(0, "qFundCode"))
+                                                         Messages.Clear()
                                                          view.SetRowCellValue(0, "qFundCode", "FUND01")
                                                          fundShown = view.GetRowCellDisplayText(0, "qFundCode")
                                                          limit = view.GetRowCellValue(0, "MaxLimit")
                                                          messagesSeen = Messages.ToArray()
                                                      End Sub)
+        ' (the screen's totals over the refused row's empty cells then end in its own error handling)
+        Assert.Equal("The Agent: AGT02 is not allowed to buy bond", vetoed.First())
+        Assert.Equal("", vetoedFundLeft)
         Assert.Empty(messagesSeen)
         Assert.Equal("FUND01", fundShown)
         Assert.Equal(5000000D, CDec(limit))

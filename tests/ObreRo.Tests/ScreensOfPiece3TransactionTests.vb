@@ -427,11 +427,15 @@ Public Class ScreensOfPiece3TransactionTests
 
                                                  Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Purchase"
                                                  ListAndPick(oUC, "CmbFundCode", "FUND02")
+                                                 ' Leaving the fund takes its custodian, CUST01.
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbFundCode"), {EventArgs.Empty})
                                                  ListAndPick(oUC, "CmbStockCode", "5347")
-                                                 ' Leaving the stock reads the fund's and the stock's rows of their lists.
+                                                 ' Leaving the stock reads the fund's and the stock's rows of their lists, and the
+                                                 ' fund's purchase fee at its custodian in the exchange's country (FUND02, CUST01, MY: 15).
                                                  GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbStockCode"), {EventArgs.Empty})
                                                  Assert.Empty(Messages)
                                                  Assert.Equal("MYR", Convert.ToString(Find(Of TextEdit)(oUC, "TxtSettCurrency").EditValue))
+                                                 Assert.Equal(15D, Convert.ToDecimal(Find(Of CalcEdit)(oUC, "CalcCustodianFee").EditValue))
                                                  ' The broker look-up lists the stock brokers, no custodian.
                                                  Dim brokerCombo As LookUpEdit = Find(Of LookUpEdit)(oUC, "CmbBrokerCode")
                                                  TypeInto(brokerCombo, "%")
@@ -448,6 +452,7 @@ Public Class ScreensOfPiece3TransactionTests
                                                  Assert.Equal("SP", Convert.ToString(staged("qTrnCode")))
                                                  Assert.Equal("FUND02|5347|BRK01|Pending Upload", String.Join("|", staged("qFundCode"), staged("qStockCode"), staged("qCPCode"), staged("Status")))
                                                  Assert.Equal(1000D, Convert.ToDecimal(staged("UnitFaceValue")))
+                                                 Assert.Equal(15D, Convert.ToDecimal(staged("CustodianFeeCC")))
                                                  Assert.NotEqual("", Convert.ToString(staged("qEventTrxID")))
 
                                                  ' Uploaded, the deal is listed again with the sample deals traded since 1 Dec 2026.

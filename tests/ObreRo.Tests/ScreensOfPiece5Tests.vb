@@ -104,7 +104,7 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal("Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "TranType")))
                     Assert.Equal("Borrowed From", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0002"), "TranType")))
 
-                    AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND001", "qStockCode", "5347", "qTrnCode", "ZO")
+                    AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND02", "qStockCode", "5347", "qTrnCode", "ZO")
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("")
                     Press(UC, "BtnSearch")
                     Assert.DoesNotContain("SBLP5-0003", ShownIn(view, "ParcelID"))

@@ -496,7 +496,7 @@ Public Class ScreensOfPiece6Tests
         Next
         Assert.Contains("SELL", exported)
         Assert.Contains("ORDER TAKEN", exported)
-        Assert.Contains("CP096", exported)
+        Assert.Contains("BNK01", exported)
     End Sub
 
     ' Property > Buy | Sell: a purchase with nothing keyed is not saved; a new property bought is
@@ -529,7 +529,7 @@ Public Class ScreensOfPiece6Tests
                                       uc.TxtStampDuty.Text = "25000"
                                       uc.TxtOtherExpenses.Text = "1500"
                                       uc.TxtRemark.Text = "Bought for rental income"
-                                      uc.CmbCP.SetMyValue("CP001")
+                                      uc.CmbCP.SetMyValue("BRK01")
                                       uc.BtnSave.PerformClick()
                                       Assert.Equal("", uc.TxtStockCode.Text)
                                       ' A sale: the property fields are keyed in buying mode (the screen asks for them), then sold.
@@ -559,7 +559,7 @@ Public Class ScreensOfPiece6Tests
                                       uc.TxtRealisedGain.Text = "150000"
                                       uc.TxtFXGain.Text = "0"
                                       uc.TxtRemark.Text = "Sold"
-                                      uc.CmbCP.SetMyValue("CP001")
+                                      uc.CmbCP.SetMyValue("BRK01")
                                       uc.BtnSave.PerformClick()
                                       uc.CmbTranMode.SelectedIndex = 1
                                       uc.CmbFundCode.SetMyValue("FUND01")

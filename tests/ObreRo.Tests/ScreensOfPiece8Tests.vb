@@ -76,7 +76,7 @@ Public Class ScreensOfPiece8Tests
                                                      Assert.Contains("AGENTC01", ListedIn(grid, "qAgentComCategory"))
                                                      Find(Of TextEdit)(ucTemp, "TxtSearch").Text = "P8CAT"
                                                      Press(ucTemp, "BtnSearch")
-                                                     Assert.Equal(New String() {"AGENCY01", "AGENCY02"}, ListedIn(grid, "qAgencyCode").OrderBy(Function(c) c).ToArray())
+                                                     Assert.Equal(New String() {"AGENCY01"}, ListedIn(grid, "qAgencyCode").ToArray())
                                                  End Sub)
     End Sub
 
@@ -637,8 +637,8 @@ Public Class ScreensOfPiece8Tests
                                                            Press(ucTemp, "btnSearch")
                                                            Assert.DoesNotContain("No data found!", Messages)
                                                            Assert.Null(Find(Of GridControl)(ucTemp, "gcHolBefore").DataSource)
-                                                           Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "P8MPF"
-                                                           Find(Of BaseEdit)(ucTemp, "cmbStockCode").EditValue = "P8MPB"
+                                                           Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "FUND02"
+                                                           Find(Of BaseEdit)(ucTemp, "cmbStockCode").EditValue = "MGS2030"
                                                            Press(ucTemp, "btnSearch")
                                                            Dim before As GridControl = Find(Of GridControl)(ucTemp, "gcHolBefore")
                                                            Assert.Equal(New String() {"P8MP01", "P8MP02"}, ListedIn(before, "qMasterID").ToArray())
@@ -743,6 +743,10 @@ Public Class ScreensOfPiece8Tests
                                                  Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridTrade")
                                                  Assert.Equal(New String() {"P8STK1", "P8STK2"}, ListedIn(grid, "qStockCode").ToArray())
                                                  Assert.Equal(New String() {"Allocated", "Pending"}, ListedIn(grid, "AlloStatus").ToArray())
+                                                 ' The pool's cash: the start-of-day cash of its fund, FUND01 (strategy GROWTH).
+                                                 Assert.Equal("145,000.00", Find(Of Control)(ucTemp, "TxtTotalPoolCash").Text)
+                                                 Assert.Equal("145,000.00", Find(Of Control)(ucTemp, "TxtTotalCashAvailable").Text)
+                                                 Assert.Equal("100 %", Find(Of Control)(ucTemp, "TxtCashBalPct").Text)
                                                  Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                  Dim action As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit = grid.RepositoryItems.OfType(Of DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)().First()
                                                  Dim raise As MethodInfo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)

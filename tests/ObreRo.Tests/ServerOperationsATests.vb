@@ -19,7 +19,7 @@ Public Class ServerOperationsATests
         For Each id As String In {cancelled, kept}
             AppServer.Store.Insert("FoCshPositionTrn", "qCshTrnID", id, "qFundCode", "FUND04", "qCPCode", "CPP5", "qCshType", "FDP", "SettCurrency", "MYR", "qStockCode", "FDP*MYR*CPP5",
                                    "FaceValue", 10000D, "Cost", 10000D, "MaturityPrinciple", 10000D, "InterestRM", 0D, "Rate", 0.04D, "Tenor", 30, "TradeDate", maturity.AddDays(-30), "MaturityDate", maturity,
-                                   "FoCshAccruedValuation", 0, "SourceBankAccNo", "BANKAC04", "RolloverFlag", 0)
+                                   "FoCshAccruedValuation", 0, "SourceBankAccNo", "BANKAC01", "RolloverFlag", 0)
         Next
         Dim UC As New UcRCFoCashPlacementEdit
         Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing

@@ -17,7 +17,7 @@ Public Class StoppedJobsATests
         AppServer.Store.Insert("aaAAASecuritySdf", "qStockCode", stock, "StockName", "Allocation test equity", "qProductType", "EQT", "StockCurrency", "MYR", "Exchange", "KLSE", "Inactive", "0")
         AppServer.Store.Insert("aaEqtSecurityPdf", "qStockCode", stock, "qEqtLink", stock, "Exchange", "KLSE")
         For Each order In {New With {.Fund = "FUND01", .Qty = "3000"}, New With {.Fund = "FUND02", .Qty = "8000"}}
-            AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", group & order.Fund, "qOrderID", "ORD" & stock & order.Fund, "qInstructionID", "N/A", "OrderGrpID", group, "qTrnCode", "SP", "qManagerCode", "MGR01", "qFundCode", order.Fund, "qStockCode", stock,
+            AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", group & order.Fund, "qOrderID", "ORD" & stock & order.Fund, "qInstructionID", "N/A", "OrderGrpID", group, "qTrnCode", "SP", "qManagerCode", "MANAGE01", "qFundCode", order.Fund, "qStockCode", stock,
                                    "SettCurrency", "MYR", "TradeDate", New Date(2026, 12, 10), "SettleDate", New Date(2026, 12, 14), "ValueDate", New Date(2026, 12, 14), "CustodianCode", "CUST01", "qCPCode", "BRK02", "MarriedDeal", "N", "MarriedBroRate", "0", "ExchgRateSF", "1", "OrderQty", order.Qty, "OrderPrice", "8.5", "OrderMV", CDbl(order.Qty) * 8.5, "OrderCost", CDbl(order.Qty) * 8.5,
                                    "AlloQty", "0", "AlloPrice", "0", "OtherFee", "0", "Uploaded", "A", "OmgeoFlag", "M", "ErrDesc", "", "Remark", "Allocation test", "Inactive", "0")
         Next

@@ -263,8 +263,8 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal({"PE01", "PE02", "PE03"}, groups.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PaymentEntity"))).OrderBy(Function(x) x).ToArray())
         Assert.Contains("FUND01", funds)
         Assert.Contains("FUND02", funds)
-        ' PE01 holds FUND01 (cash 1) and FUND02 (cash 2)
-        Assert.Equal(3D, CDec(groups.Select("PaymentEntity = 'PE01'")(0)("TotalCashAvailable")))
+        ' PE01 holds FUND01 (cash 145,000) and FUND02 (cash 85,000)
+        Assert.Equal(230000D, CDec(groups.Select("PaymentEntity = 'PE01'")(0)("TotalCashAvailable")))
         Assert.Equal(groups.Rows.Count + 1, groupsAfterNew)
     End Sub
 

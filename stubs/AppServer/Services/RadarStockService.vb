@@ -141,8 +141,13 @@ Namespace Services
             Next
         End Sub
 
+        ' The funds of the strategies chosen, each with its cash available (GetFundCashAvailable).
         Public Function GenFundListWithCashAvailable(ByVal ChkCmbStrategy As String, ByVal Sec As String) As DsProEqtFo.GenFundListWithCashAvailableDataTable Implements IRadarStockService.GenFundListWithCashAvailable
-            Return ListRows(New DsProEqtFo.GenFundListWithCashAvailableDataTable, "qStockCode", KeyOrAll(Sec))
+            Dim result As New DsProEqtFo.GenFundListWithCashAvailableDataTable
+            For Each fund As DataRow In FundsOf("S", ChkCmbStrategy)
+                result.Rows.Add(GetFundCashAvailable(Text(fund("qFundCode")), Sec), Text(fund("qFundCode")))
+            Next
+            Return result
         End Function
 
         Public Function GetAvgCostFCEQT_ByDateFundGrpStock(ByVal GetBoBizDate As Date, ByVal FundGrpCode As String, ByVal qStockCode As String) As Double Implements IRadarStockService.GetAvgCostFCEQT_ByDateFundGrpStock
@@ -367,8 +372,10 @@ Namespace Services
             Return ListRows(New DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable, "qFundGrpCode", KeyOrAll(FundGrpCode))
         End Function
 
+        ' The fund's cash available: its start-of-day cash available (sp_GenRCSODCashAvailable), as the cash
+        ' placement screens list it.
         Public Function GetFundCashAvailable(ByVal FundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetFundCashAvailable
-            Return 0
+            Return SumOf("sp_GenRCSODCashAvailable", "CashAvailable", "qFundCode", If(FundCode, ""))
         End Function
 
         Public Function GetFundWithdrawalList() As DsProEqtFo.sp_PoolWithdrawalListDataTable Implements IRadarStockService.GetFundWithdrawalList
@@ -639,8 +646,11 @@ Namespace Services
             Return ListRows(New DsProEqtFo.PoolFundAllocationSummaryDataTable)
         End Function
 
+        ' The pool's cash: the cash available of the funds that follow a strategy (the pool orders' funds;
+        ' the pool's name, arg0, names no stored strategy). The pool cash (arg1 0) and the cash balance
+        ' (arg1 1) are the same figure: the start-of-day cash available is the only cash the store holds.
         Public Function GetPoolFundCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal Implements IRadarStockService.GetPoolFundCashAvailable
-            Return 0
+            Return FundsOf("S", arg0).Sum(Function(f) GetFundCashAvailable(Text(f("qFundCode")), ""))
         End Function
 
         Public Function GetPoolFundCashAvailableListing(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing
@@ -726,8 +736,10 @@ Namespace Services
             Return ListRows(New DsProEqtFo.sp_PoolSubPoolAllocationDataTable, "qStockCode", KeyOrAll(StockCode))
         End Function
 
+        ' For a buy, the pool's cash (GetPoolFundCashAvailable); for a sell, what the pool's funds hold of the stock.
         Public Function GetSubPoolFundCashAvailableOrHolding(ByVal StockCode As String, ByVal BuySell As String) As Decimal Implements IRadarStockService.GetSubPoolFundCashAvailableOrHolding
-            Return 0
+            If Not String.Equals(BuySell, "SELL", StringComparison.OrdinalIgnoreCase) Then Return GetPoolFundCashAvailable("", 0, "")
+            Return FundsOf("S", "").Sum(Function(f) GetPoolRTCCurrentHolding(Text(f("qFundCode")), StockCode))
         End Function
 
         Public Function GetTotalNAVByFundGrpDate(ByVal BoBizDate As Date, ByVal FundGrpCode As String) As Double Implements IRadarStockService.GetTotalNAVByFundGrpDate

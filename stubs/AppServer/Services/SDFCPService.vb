@@ -63,7 +63,8 @@ Namespace Services
         End Function
 
         Public Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
-            Return True
+            ' The agent may deal in the asset class (arg1, e.g. BND) unless its _AgentAssetClassSdf row of that class carries the veto flag.
+            Return Not StoreRows("_AgentAssetClassSdf", "qAgentCode", If(AgentCode, ""), "qComAssetClass", If(arg1, "")).Rows.Cast(Of DataRow).Any(Function(r) r.Table.Columns.Contains("VetoFlag") AndAlso True.Equals(ToType(r("VetoFlag"), GetType(Boolean))))
         End Function
 
         Public Sub CreateAgentPair(ByVal EffectiveDate As Date, ByVal AgentCommCat As String) Implements ISDFCPService.CreateAgentPair
@@ -309,7 +310,12 @@ Namespace Services
         End Function
 
         Public Function GetCustodianFee(ByVal FundCode As String, ByVal arg1 As String, ByVal Custodian As String, ByVal ExchgCode As String, ByVal GetTrnCode As String) As Decimal Implements ISDFCPService.GetCustodianFee
-            Return 0
+            ' The fund's transaction fee at the custodian in the exchange's country (aaAAACustodianSdf): SellTranFee for a
+            ' sale or short sell (SS, SY), TranFee for a purchase or buy back; 0 where no fee is stored.
+            Dim country As String = Desc("qCountryID", "aaAAAExchangeSdf", "qExchgCode", ExchgCode)
+            Dim fee As DataRow = StoreRows("aaAAACustodianSdf", "qFundCode", If(FundCode, ""), "qCPCode", If(Custodian, ""), "qCountryID", country).Rows.Cast(Of DataRow).FirstOrDefault()
+            If fee Is Nothing Then Return 0
+            Return CDec(Num(fee(If(GetTrnCode = "SS" OrElse GetTrnCode = "SY", "SellTranFee", "TranFee"))))
         End Function
 
         Public Function GetCustodianFeeByCP_FC_CID(ByVal CPCode As String, ByVal FundCode As String, ByVal Country As String) As dsSDFCP.aaAAACustodianSdfDataTable Implements ISDFCPService.GetCustodianFeeByCP_FC_CID
