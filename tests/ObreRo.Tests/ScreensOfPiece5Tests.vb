@@ -769,7 +769,7 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal(500000D, CDec(view.GetRowCellValue(fund04, "CashAvailable")))
                     Assert.Equal(420000D, CDec(view.GetRowCellValue(fund04, "CashLeft")))
                     Assert.Equal(4D, CDec(view.GetRowCellValue(fund04, "Rate")))
-                    Assert.Equal(-29999D, CDec(view.GetRowCellValue(ids.IndexOf("P5PLC04"), "CashLeft")))
+                    Assert.Equal(115000D, CDec(view.GetRowCellValue(ids.IndexOf("P5PLC04"), "CashLeft")))
                 End Sub)
     End Sub
 End Class

@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of FoLnkPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("FoLnkPositionTrn", "AltCurrency", GetType(String), "AltCurUFV", GetType(String), "BaseCurrency", GetType(String), "EmailStatus", GetType(String), "ExcelBasis", GetType(Int32), "ExchgRateSF", GetType(String), "ExpiryDate", GetType(DateTime), "fPriceMultiple", GetType(Decimal), "KeyInBy", GetType(String), "LNPrice", GetType(Decimal), "MaturityDate", GetType(DateTime), "MaturityProfit", GetType(Decimal), "OrderPrincipalAmt", GetType(Double), "OrderWSYield", GetType(Decimal), "OrderYield", GetType(Int32), "PayDate", GetType(DateTime), "PrincipalAmt", GetType(Decimal), "qCPCode", GetType(String), "qCurrencyPair", GetType(String), "qDerType", GetType(String), "qFundCode", GetType(String), "qLnkOrderID", GetType(String), "qLnkTrnID", GetType(String), "qRepresentativeID", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "Remarks", GetType(String), "SettCurrency", GetType(String), "SettleAmount", GetType(Decimal), "SpotPrice", GetType(Decimal), "StrikePrice", GetType(Decimal), "Tenor", GetType(Decimal), "TradeDate", GetType(DateTime), "TreasuryDealer", GetType(String), "UnderlyingAsset", GetType(String), "Uploaded", GetType(String), "ValueDate", GetType(DateTime), "WSProfit", GetType(Decimal), "WSYield", GetType(Decimal), "Yield", GetType(Int32), "ConvertUnderlying", GetType(String), "CurrentMktYield", GetType(Decimal), "HandlingFee", GetType(Decimal), "HandlingRate", GetType(Decimal), "MaturityMasterID", GetType(String), "Spread", GetType(Decimal), "qInstructionID", GetType(String))
+                MyBase.New("FoLnkPositionTrn", "AltCurrency", GetType(String), "AltCurUFV", GetType(String), "BaseCurrency", GetType(String), "EmailStatus", GetType(String), "ExcelBasis", GetType(Int32), "ExchgRateSF", GetType(String), "ExpiryDate", GetType(DateTime), "fPriceMultiple", GetType(Decimal), "KeyInBy", GetType(String), "LNPrice", GetType(Decimal), "MaturityDate", GetType(DateTime), "MaturityProfit", GetType(Decimal), "OrderPrincipalAmt", GetType(Double), "OrderWSYield", GetType(Decimal), "OrderYield", GetType(Decimal), "PayDate", GetType(DateTime), "PrincipalAmt", GetType(Decimal), "qCPCode", GetType(String), "qCurrencyPair", GetType(String), "qDerType", GetType(String), "qFundCode", GetType(String), "qLnkOrderID", GetType(String), "qLnkTrnID", GetType(String), "qRepresentativeID", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "Remarks", GetType(String), "SettCurrency", GetType(String), "SettleAmount", GetType(Decimal), "SpotPrice", GetType(Decimal), "StrikePrice", GetType(Decimal), "Tenor", GetType(Decimal), "TradeDate", GetType(DateTime), "TreasuryDealer", GetType(String), "UnderlyingAsset", GetType(String), "Uploaded", GetType(String), "ValueDate", GetType(DateTime), "WSProfit", GetType(Decimal), "WSYield", GetType(Decimal), "Yield", GetType(Decimal), "ConvertUnderlying", GetType(String), "CurrentMktYield", GetType(Decimal), "HandlingFee", GetType(Decimal), "HandlingRate", GetType(Decimal), "MaturityMasterID", GetType(String), "Spread", GetType(Decimal), "qInstructionID", GetType(String))
             End Sub
 
             Public Function NewFoLnkPositionTrnRow() As FoLnkPositionTrnRow
@@ -147,11 +147,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property OrderYield As Integer
+            Public Property OrderYield As Decimal
                 Get
-                    Return GetValue(Of Integer)("OrderYield")
+                    Return GetValue(Of Decimal)("OrderYield")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("OrderYield") = value
                 End Set
             End Property
@@ -372,11 +372,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property Yield As Integer
+            Public Property Yield As Decimal
                 Get
-                    Return GetValue(Of Integer)("Yield")
+                    Return GetValue(Of Decimal)("Yield")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("Yield") = value
                 End Set
             End Property
