@@ -4,9 +4,10 @@ Imports ObreRo
 ''' <summary>Jobs of issue 53 that answered a fixed value, through their screens.</summary>
 Public Class Jobs53ATests
 
-    ' EQUITY > Order, By Strategy > Pool Order > Ad Hoc: the cash available is the fund's start-of-day
-    ' cash (FUND01 145,000, also the whole of strategy GROWTH's), the last price 5347's close of 13.00;
-    ' 1,000 units (13,000.00) are within it, and the buy order is made for FUND01.
+    ' The ad hoc pool order (EQUITY > Order, By Strategy > Generate Pool Orders > Ad Hoc, a button its
+    ' designer leaves disabled): the cash available is the fund's start-of-day cash (FUND01 145,000,
+    ' also the whole of strategy GROWTH's), the last price 5347's close of 13.00; 1,000 units
+    ' (13,000.00) are within it, and the buy order is made for FUND01.
     <Fact>
     Public Sub AdHocBuyOrderTakesTheFundsCashAndIsMade()
         SignIn()
