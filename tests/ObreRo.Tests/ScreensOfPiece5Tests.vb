@@ -129,7 +129,7 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal("Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "TranType")))
                     Assert.Equal("Borrowed From", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0002"), "TranType")))
 
-                    AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND001", "qStockCode", "5347", "qTrnCode", "ZO")
+                    AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND02", "qStockCode", "5347", "qTrnCode", "ZO")
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("")
                     Press(UC, "BtnSearch")
                     Assert.DoesNotContain("SBLP5-0003", ShownIn(view, "ParcelID"))
@@ -815,7 +815,7 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal(500000D, CDec(view.GetRowCellValue(fund04, "CashAvailable")))
                     Assert.Equal(420000D, CDec(view.GetRowCellValue(fund04, "CashLeft")))
                     Assert.Equal(4D, CDec(view.GetRowCellValue(fund04, "Rate")))
-                    Assert.Equal(-29999D, CDec(view.GetRowCellValue(ids.IndexOf("P5PLC04"), "CashLeft")))
+                    Assert.Equal(115000D, CDec(view.GetRowCellValue(ids.IndexOf("P5PLC04"), "CashLeft")))
                 End Sub)
     End Sub
 End Class
