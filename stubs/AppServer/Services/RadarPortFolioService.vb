@@ -205,7 +205,13 @@ Namespace Services
         End Function
 
         Public Function GetCollateralHoldingByqFundCode(ByVal FundCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetCollateralHoldingByqFundCode
-            Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode))
+            ' The fund's holdings; one stored without an investment type takes the fund's, as GetTranInvType gives a new one.
+            Dim result As DsProGenBo.BoAAAPositionMstHstDataTable = ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode))
+            For Each row As DataRow In result.Rows
+                If IsDBNull(row("qInvType")) Then row("qInvType") = If(Find("qInvType", "aaAAAFundSdf", "qFundCode", row("qFundCode")), "")
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCorpEventAfterSplit(ByVal EventID As String, ByVal TranDate As Date, ByVal DateValue As Date, ByVal BatchFundCode As String, ByVal BatchStockCode As String, ByVal TrnCode As String) As DsProEqtBo.spGetCorpEvtSplitDataDataTable Implements IRadarPortFolioService.GetCorpEventAfterSplit
