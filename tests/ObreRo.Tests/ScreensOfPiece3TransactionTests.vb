@@ -358,6 +358,9 @@ Public Class ScreensOfPiece3TransactionTests
     <Fact>
     Public Sub SimpleSettlementListsTheUnsettledTradesSettlesTheOneTickedOnceAPaymentModeIsChosenAndReversesIt()
         SignIn()
+        ' The stand-in takes the user who signed in last as the one keying in (another test may have
+        ' signed someone else in).
+        FendarenServiceRef.FendarenServices.SecurityService.Authentication(FendarenServiceRef.FendarenServices.SecurityManager.BuildAuthenticationString("admin", "Admin@2026"), "127.0.0.1", Environment.MachineName, "", "")
         Dim oUC As New UcRPSimpleSettlement
         Dim eodDone As DataRow = StoreRows("_Setting").First(Function(r) Convert.ToString(r("S_Name")) = "EODCompleted_OP_UW")
         Dim eodBefore As Object = eodDone("S_Value")
