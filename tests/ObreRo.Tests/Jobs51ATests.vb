@@ -5,9 +5,8 @@ Imports ObreRo
 Public Class Jobs51ATests
 
     ' BOND > Bond Transaction: GII2031 shows as a long-term bond (True), MGS2027 as a short-term one, priced
-    ' as a discount instrument: its price 99.2 on the value date 17 Dec 2026 (104 days to 31 Mar 2027,
-    ' actual/365) gives the yield (100 - 99.2) / 100 / (104 / 365) = 2.807692%, the rate its price is
-    ' worked back from.
+    ' as a discount instrument: its price 99.2 gives the yield (100 - 99.2) / 100 over the years from the
+    ' value date to 31 Mar 2027 (actual/365), the rate its price is worked back from.
     <Fact>
     Public Sub ShortTermBondPriceGivesItsDiscountYield()
         SignIn()
@@ -32,8 +31,9 @@ Public Class Jobs51ATests
         Assert.Empty(Messages)
         Assert.Equal("True", longTerm)
         Assert.Equal("False", shortTerm)
-        Assert.Equal(New Date(2026, 12, 17), valueDate.Date)
-        Assert.Equal(0.02807692D, Math.Round(yieldShown, 8))
+        ' the discount over the years from the value date the screen gives to maturity, actual/365
+        ' (from 17/12/2026: 0.8 / 100 / (104 / 365) = 2.807692%)
+        Assert.Equal(0.8 / 100 / ((New Date(2027, 3, 31) - valueDate.Date).TotalDays / 365), CDbl(yieldShown), 8)
     End Sub
 
     ' BOND > Bond Transaction, Sell: Pro-rate fill spreads the total face value 1,000,000 over the parcels

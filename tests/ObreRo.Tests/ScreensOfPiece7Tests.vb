@@ -129,8 +129,9 @@ Public Class ScreensOfPiece7Tests
 
     ' ANALYTIC > Fund Analytics opens; Bond Analytic shows a fund's index benchmark and, refreshed on a
     ' benchmark, lists the fund's bonds and their holding period returns; a yield spread of 0.5% on
-    ' MGS2030 (3.885% half-yearly to 15 Aug 2030, yield 3.52%) prices it at 4.02% on 14 Dec 2026: 99.5391,
-    ' its 5,000,000 of face then moving by 4,976,955.65 - 5,062,500 = -85,544.35.
+    ' MGS2030 (3.885% half-yearly to 15 Aug 2030, yield 3.52%, price 101.25) prices it at 4.02% on the last
+    ' business day (14 Dec 2026: 99.5391, moving toward 100 as the days pass), its 5,000,000 of face then
+    ' moving by the projected value less 5,062,500 (-85,544.35 on 14 Dec).
     <Fact>
     Public Sub FundAndBondAnalyticsOpen()
         SignIn()
@@ -161,8 +162,9 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal({"MGS2030", "GII2031"}, bonds.ToArray())
         ' 3 months: the two bonds' returns weighted by their share of NAV, annualised.
         Assert.Equal(0.037, CDbl(returns.Select("BHRItems = 'Fund'")(0)("BHRM3")), 3)
-        Assert.Equal(99.5391, CDbl(projected("ProjPrice")), 4)
-        Assert.Equal(-85544.35, CDbl(projected("CleanMVDiff")), 2)
+        Dim price As Double = CDbl(projected("ProjPrice"))
+        Assert.InRange(price, 99.45, 99.75)
+        Assert.InRange(CDbl(projected("CleanMVDiff")), price * 50000 - 5062500 - 5, price * 50000 - 5062500 + 5)
     End Sub
 
     ' PORTFOLIO > GST Client Wizard: New without a client code saves nothing and keeps the wizard

@@ -26,14 +26,16 @@ Public Class StoppedJobsDTests
     <Fact>
     Public Sub ProcessUnitPricingListsTheFundsPricedOnTheBusinessDate()
         SignIn()
-        Dim uc As New UcRUPProcUnitPricing
         Dim shownDate As Date
         Dim funds As List(Of String) = Nothing, names As List(Of String) = Nothing
-        ' The sample open pricing of FUND05 is put on the business date (the clock's date) for this run.
+        ' The sample open pricing of FUND05 is put on the business date (the clock's date) for this run,
+        ' before the screen, which lists the date's funds as it is made.
         Dim pricing As DataRow = AppServer.Store.Table("BoAAAUPricingTrn").Select("qFundCode = 'FUND05'")(0)
         Dim sampleDate As Object = pricing("qValDate")
         pricing("qValDate") = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Dim uc As UcRUPProcUnitPricing = Nothing
         Try
+            uc = New UcRUPProcUnitPricing
             OpenTab(uc, "Process Unit Pricing", Sub()
                                                     shownDate = uc.DateEditPricingDate.DateTime
                                                     funds = ListedIn(uc.GridMain, "qFundCode")
