@@ -58,9 +58,9 @@ Namespace Services
             ' The units recalled (RecallReturn 0) or returned (1) of the parcel mature: a transaction of the parcel's SBL
             ' position, trade code ZM, the units as sent, on the recall date and settled on the settlement date, unsettled;
             ' GetSBLTotalMaturedUnitByMasterID sums them. No fee or interest is booked (that is the interest roll's).
-            Dim master As String = Desc("qMasterID", "BoAAAPositionMstHst", "ParcelID", ParcelID, "AND qProductType = 'SBL'")
-            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("SBM"), "qMasterID", master, "qProductType", "SBL", "qTrnCode", "ZM", "qFundCode", Desc("qFundCode", "BoAAAPositionMstHst", "qMasterID", master),
-                   "qStockCode", Desc("qStockCode", "BoAAAPositionMstHst", "qMasterID", master), "qCPCode", Desc("qCPCode", "BoAAAPositionMstHst", "qMasterID", master),
+            Dim position As DataRow = Table("BoAAAPositionMstHst").Select().First(Function(r) Matches(r, {"ParcelID", ParcelID, "qProductType", "SBL"}))
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("SBM"), "qMasterID", position("qMasterID"), "qProductType", "SBL", "qTrnCode", "ZM", "qFundCode", position("qFundCode"),
+                   "qStockCode", position("qStockCode"), "qCPCode", position("qCPCode"),
                    "TradeDate", DtRecallDate, "AccDate", DtRecallDate, "PayDate", DtSettleDate, "UnitFaceValue", RecallQty, "Remarks", If(RecallReturn = 1, "Return", "Recall"), "SettFlag", "0")
         End Sub
 
@@ -364,12 +364,7 @@ Namespace Services
 
         Public Function GetUnsettleSBLTrn(ByVal SettleDate As Date) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements ITransactionService.GetUnsettleSBLTrn
             ' The SBL trades not settled (Unsettled).
-            Dim result As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable = ListRows(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, "qProductType", "SBL")
-            For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(Function(r) Not Unsettled(r)).ToArray()
-                row.Delete()
-            Next
-            result.AcceptChanges()
-            Return result
+            Return RowsWhere(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, Function(r) Unsettled(r) AndAlso Matches(r, {"qProductType", "SBL"}))
         End Function
 
         Public Function GetXenosSchedulerExceptionCount() As Double Implements ITransactionService.GetXenosSchedulerExceptionCount
