@@ -78,7 +78,27 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ' Set when the user starts to change the value (since the editor got the focus or was last validated);
+        ' going True it raises Modified.
+        Private m_isModified As Boolean
         Public Property IsModified As Boolean
+            Get
+                Return m_isModified
+            End Get
+            Set(value As Boolean)
+                If m_isModified = value Then Return
+                m_isModified = value
+                If value Then RaiseEvent Modified(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        ' True while the user works in the editor: its inner control holds the focus, so what it is given is
+        ' the user's input (typed, picked or pasted), as the suite takes what its active editor is given.
+        Protected ReadOnly Property IsUserEditing As Boolean
+            Get
+                Return ContainsFocus
+            End Get
+        End Property
 
         ' Stores a new value; fromUser is True when the inner control already shows it.
         Protected Function SetEditValueCore(value As Object, fromUser As Boolean) As Boolean
@@ -95,7 +115,7 @@ Namespace DevExpress.XtraEditors
             m_oldEditValue = m_editValue
             m_editValue = e.NewValue
             If Not fromUser OrElse Not Object.Equals(e.NewValue, value) Then UpdateDisplay()
-            If fromUser Then IsModified = True
+            If fromUser AndAlso IsUserEditing Then IsModified = True
             OnEditValueChanged(EventArgs.Empty)
             Return True
         End Function
@@ -198,6 +218,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnEnter(e As EventArgs)
+            IsModified = False
             MyBase.OnEnter(e)
             m_properties.RaiseEnter(Me, e)
         End Sub
@@ -210,6 +231,12 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
             m_properties.RaiseValidating(Me, e)
+        End Sub
+
+        ' A validated value is no longer modified: the next change raises Modified again.
+        Protected Overrides Sub OnValidated(e As EventArgs)
+            IsModified = False
+            MyBase.OnValidated(e)
         End Sub
 
         Public Shadows Function Focus() As Boolean
