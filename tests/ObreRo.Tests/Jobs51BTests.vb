@@ -5,13 +5,13 @@ Imports ObreRo
 ''' <summary>Derivative jobs of issue 51 that answered a fixed value or changed nothing, through their screens.</summary>
 Public Class Jobs51BTests
 
-    ' PORTFOLIO > Linked Note Deal Entry, DCI: USD 100,000 at 5% from 17/12/2026 to 15/03/2027 on
-    ' actual/actual earns 100,000 x 5% x 88 / 365 = 1,205.48.
+    ' PORTFOLIO > Linked Note Deal Entry, DCI: USD 100,000 at 5% (typed 5 in the percent field Yield To
+    ' Bank) from 17/12/2026 to 15/03/2027 on actual/actual earns 100,000 x 5% x 88 / 365 = 1,205.48.
     <Fact>
     Public Sub DciInterestIsWorkedOutOnItsDayCountBasis()
         SignIn()
         Dim uc As New UCRDLNKDealEntry
-        Dim interest As Decimal = 0
+        Dim interest As Decimal = 0, yieldHeld As Decimal = 0
         OpenTab(uc, "Linked Note Deal Entry", Sub()
                                                   uc.rdgLinkedType.SelectedIndex = 1
                                                   uc.cmbBaseCurr.EditValue = "USD"
@@ -19,9 +19,11 @@ Public Class Jobs51BTests
                                                   uc.dtpMaturityDate.DateTime = New Date(2027, 3, 15)
                                                   uc.calcPrincipalAmt.Value = 100000
                                                   uc.cmbExcelBasis.SelectedIndex = 1
-                                                  uc.calcYTBank.Value = 0.05D
+                                                  Jobs56BTests.TypeAsUser(uc.calcYTBank, "5")
+                                                  yieldHeld = uc.calcYTBank.Value
                                                   interest = uc.calcIntAmount.Value
                                               End Sub)
+        Assert.Equal(0.05D, yieldHeld)
         Assert.Equal(1205.48D, interest)
     End Sub
 

@@ -58,7 +58,9 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        ' The value that typed text stands for.
+        ' The value that typed text stands for. A "p" (percent) mask holds the fraction: the number the user
+        ' types (or the shown "5 %") is a percent, 5 is held as 0.05; text that code gives the editor is the value
+        ' itself unless it shows a "%". A "P" mask holds the number as typed.
         Protected Overridable Function ParseText(text As String) As Object
             If IsNumeric Then
                 If String.IsNullOrWhiteSpace(text) Then Return Nothing
@@ -67,7 +69,7 @@ Namespace DevExpress.XtraEditors
                 s = s.Trim("("c, ")"c, "%"c, " "c)
                 Dim d As Decimal
                 If Decimal.TryParse(s, NumberStyles.Any, CultureInfo.CurrentCulture, d) Then
-                    If MaskString.StartsWith("p", StringComparison.OrdinalIgnoreCase) AndAlso text.Contains("%") Then d /= 100D
+                    If MaskString.StartsWith("p", StringComparison.Ordinal) AndAlso (IsUserEditing OrElse text.Contains("%")) Then d /= 100D
                     Return If(neg, -d, d)
                 End If
                 Return m_editValue
@@ -95,6 +97,8 @@ Namespace DevExpress.XtraEditors
                         Dim d As Decimal
                         If Decimal.TryParse(v.ToString(), NumberStyles.Any, CultureInfo.CurrentCulture, d) Then v = d
                     End If
+                    ' "P" shows the number held with a percent sign (the format would multiply it by 100).
+                    If IsNumeric AndAlso MaskString.StartsWith("P", StringComparison.Ordinal) AndAlso TypeOf v Is Decimal Then v = DirectCast(v, Decimal) / 100D
                     Return DirectCast(v, IFormattable).ToString(MaskString, CultureInfo.CurrentCulture)
                 Catch ex As FormatException
                 End Try
