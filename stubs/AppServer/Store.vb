@@ -342,6 +342,7 @@ Public Module Store
             If query.Groups(1).Success AndAlso columns.Length > 0 Then Return view.ToTable(True, columns)
             Return view.ToTable()
         End If
+        If name.Equals("v_MasterSecurity", StringComparison.OrdinalIgnoreCase) Then Return MasterSecurity()
         If kinds.Count = 0 AndAlso Not Regex.IsMatch(name, "^\S+\s+[A-Za-z]$") Then Return Table(name)
 
         Dim tables As List(Of String) = parts.ToList()
@@ -379,6 +380,28 @@ Public Module Store
             Next
         Next
         Return joined
+    End Function
+
+    ''' <summary>
+    ''' The view v_MasterSecurity (the sale and close look-ups read it): each row of the positions'
+    ''' history with its security's name, currency and exchange, and for a derivative its type,
+    ''' exchange, basis and frequency (aaDerSecurityPdf) under the view's names.
+    ''' </summary>
+    Private Function MasterSecurity() As DataTable
+        Dim view As DataTable = LookUpSource("BoAAAPositionMstHst M Left Join aaAAASecuritySdf S On M.qStockCode = S.qStockCode")
+        Dim derivative As New Dictionary(Of String, String) From {{"DEV_qDerType", "qDerType"}, {"Dev_Exchange", "Exchange"}, {"Dev_Basis", "Basis"}, {"Dev_iFrequency", "iFrecuency"}}
+        For Each name As String In derivative.Keys
+            If Not view.Columns.Contains(name) Then view.Columns.Add(name)
+        Next
+        Dim securities As DataTable = Table("aaDerSecurityPdf")
+        For Each row As DataRow In view.Rows
+            Dim security As DataRow = securities.Select().FirstOrDefault(Function(d) Same(d("qStockCode"), Text(row("qStockCode"))))
+            If security Is Nothing Then Continue For
+            For Each pair In derivative.Where(Function(p) securities.Columns.Contains(p.Value))
+                row(pair.Key) = security(pair.Value)
+            Next
+        Next
+        Return view
     End Function
 
     ''' <summary>The S_Value of the company setting (_Setting row) of that name, "" when none.</summary>

@@ -12,7 +12,8 @@ Namespace Services
         ''' criteria, table "QuickCMBColumn" the fields the look-up shows and their captions. v_sKey
         ''' is a LIKE pattern on the code or the name ("%%" for all; a trailing "%" is implied).
         ''' v_sCriteria is the parent value where the code table has a ParamField (the country of
-        ''' STATESDF; "%%" for any), else a condition on the table's columns; a part of it the store
+        ''' STATESDF; "%%" for any) and it is a plain value, else a condition on the table's columns
+        ''' (a broker look-up gets either, its code or "qCPCode='...'"); a part of a condition the store
         ''' can't evaluate (a sub-query, a GROUP BY or ORDER BY) is left out. An unknown code answers no rows.
         ''' </summary>
         Public Function QuickCMB(ByVal v_sTable As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sCol As String) As DataSet Implements IUtilityService.QuickCMB
@@ -43,7 +44,7 @@ Namespace Services
             Dim lstFilter As New List(Of String)
             If drDef("BaseCriteria").ToString <> "" Then lstFilter.Add(drDef("BaseCriteria").ToString)
             If v_sCriteria <> "" Then
-                If drDef("ParamField").ToString <> "" Then
+                If drDef("ParamField").ToString <> "" AndAlso Not Regex.IsMatch(v_sCriteria, "[=<>]|\s(like|in|is)\s", RegexOptions.IgnoreCase) Then
                     ' A parent value of only "%" (any) filters nothing.
                     If v_sCriteria.Trim("%"c) <> "" Then lstFilter.Add(drDef("ParamField").ToString & " = '" & Replace(v_sCriteria, "'", "''") & "'")
                 Else
