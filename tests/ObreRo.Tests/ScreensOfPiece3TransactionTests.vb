@@ -512,7 +512,61 @@ Public Class ScreensOfPiece3TransactionTests
                                                  view.FocusedRowHandle = ShownIn(view, "qEventTrxID").IndexOf("J45CEQT01")
                                                  DoubleClickGrid(Find(Of GridControl)(oUC, "GridMst"))
                                                  Assert.Equal("5000|13.2|2026-12-10|2026-12-14", String.Join("|", Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue, Find(Of TextEdit)(oUC, "TxtPrice").EditValue, CDate(Find(Of DateEdit)(oUC, "DtpTradeDate").EditValue).ToString("yyyy-MM-dd"), CDate(Find(Of DateEdit)(oUC, "DtpSettDate").EditValue).ToString("yyyy-MM-dd")))
+                                                 ' ... with its own broker, BRK02, which Save To Grid stages it with again.
+                                                 Assert.Equal("BRK02", Convert.ToString(Find(Of LookUpEdit)(oUC, "CmbBrokerCode").EditValue))
+                                                 Press(oUC, "BtnSaveToGrid")
+                                                 Dim restaged As DataRow = listed.Rows.Cast(Of DataRow)().Single(Function(r) Convert.ToString(r("qEventTrxID")) = "J45CEQT01")
+                                                 Assert.Equal("BRK02|Pending Upload", String.Join("|", restaged("qCPCode"), restaged("Status")))
                                              End Sub)
+    End Sub
+
+    ' A sale: the stock look-up lists the held parcels of the stock (the master positions with their
+    ' securities' name, currency and exchange); leaving the stock takes the picked parcel's holding as
+    ' the quantity, and the sale is staged and uploaded with the parcel's master ID.
+    <Fact>
+    Public Sub EquityDealEntryEntersASaleOfAHeldParcel()
+        SignIn()
+        Dim oUC As New UcRPEQTDealEntryScr
+        Dim parcelID As String = Nothing
+        Dim before As String() = StoreRows("BoAAAPositionTrn").Select(Function(r) Convert.ToString(r("qEventTrxID"))).ToArray()
+        OpenTabCheckingLoad(oUC, "Equity Deal Entry Screen", Sub()
+                                                 Press(oUC, "BtnEntry")
+                                                 Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Sale"
+                                                 ListAndPick(oUC, "CmbFundCode", "FUND02")
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbFundCode"), {EventArgs.Empty})
+                                                 Dim stockCombo As LookUpEdit = Find(Of LookUpEdit)(oUC, "CmbStockCode")
+                                                 ListAndPick(oUC, "CmbStockCode", "5347")
+                                                 Dim parcels As DataTable = CType(stockCombo.Properties.DataSource, DataTable)
+                                                 Dim held As String() = StoreRows("BoAAAPositionMstHst").Where(Function(r) Convert.ToString(r("qStockCode")) = "5347" AndAlso Convert.ToString(r("qProductType")) = "EQT" AndAlso Convert.ToString(r("qMasterFlag")) = "1").Select(Function(r) Convert.ToString(r("qMasterID"))).OrderBy(Function(id) id).ToArray()
+                                                 Assert.NotEmpty(held)
+                                                 Assert.Equal(held, parcels.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r("qMasterID"))).OrderBy(Function(id) id).ToArray())
+                                                 Assert.All(parcels.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal("Tenaga Nasional Berhad|MYR|KLSE", String.Join("|", r("StockName"), r("StockCurrency"), r("Exchange"))))
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(stockCombo, {EventArgs.Empty})
+                                                 Assert.Empty(Messages)
+                                                 Dim parcel As DataRow = parcels.Rows(stockCombo.ItemIndex)
+                                                 parcelID = Convert.ToString(parcel("qMasterID"))
+                                                 Assert.Equal(CDec(parcel("UnitFaceValue")), CDec(Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue))
+                                                 Assert.Equal("MYR", Convert.ToString(Find(Of TextEdit)(oUC, "TxtSettCurrency").EditValue))
+                                                 Dim brokerCombo As LookUpEdit = Find(Of LookUpEdit)(oUC, "CmbBrokerCode")
+                                                 TypeInto(brokerCombo, "%")
+                                                 brokerCombo.ClosePopup()
+                                                 brokerCombo.EditValue = "BRK01"
+                                                 Pick(oUC, "CmbCustodian", "CUST01")
+                                                 Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue = 1000D
+                                                 Find(Of TextEdit)(oUC, "TxtPrice").EditValue = 11D
+                                                 Press(oUC, "BtnSaveToGrid")
+                                                 Dim staged As DataRow = CType(Find(Of GridControl)(oUC, "GridMst").DataSource, DataTable).Rows.Cast(Of DataRow)().Single()
+                                                 Assert.Equal("SS|FUND02|5347|BRK01|" & parcelID, String.Join("|", staged("qTrnCode"), staged("qFundCode"), staged("qStockCode"), staged("qCPCode"), staged("qMasterID")))
+                                                 Assert.Equal(-1000D, CDec(staged("UnitFaceValue")))
+                                                 Answers.Enqueue(DialogResult.Yes)
+                                                 Press(oUC, "BtnUpload")
+                                                 Assert.Contains("1 Transaction(s) Uploaded. Please roll EQT Transaction for any backdated transaction(s).", Messages)
+                                             End Sub)
+        Dim saved As DataRow = StoreRows("BoAAAPositionTrn").Single(Function(r) Not before.Contains(Convert.ToString(r("qEventTrxID"))))
+        Dim sale As String = String.Join("|", saved("qTrnCode"), saved("qFundCode"), saved("qStockCode"), saved("qCPCode"), saved("qMasterID"), CDec(saved("UnitFaceValue")), CDec(saved("TranPrice")))
+        ' the sale would be listed by the deal search of the screen's other test
+        saved.Table.Rows.Remove(saved)
+        Assert.Equal("SS|FUND02|5347|BRK01|" & parcelID & "|-1000|11", sale)
     End Sub
 
     <Fact>
