@@ -370,7 +370,7 @@ Public Class PricingAndCashServiceScreensTests
     ' journals: the pending journals of the date are listed; one keyed in by the approver is refused,
     ' another is approved (on the server) and leaves the pending list. The bond and equity deals listed
     ' are those traded on the date; a bond deal approved leaves the list. The cash deals and the UTF orders
-    ' traded on a date are listed by their class.
+    ' traded on a date are listed by their class, those approved already shown approved.
     <Fact>
     Public Sub ManualJournalIsApprovedAndLeavesThePendingList()
         SignIn()
@@ -380,6 +380,7 @@ Public Class PricingAndCashServiceScreensTests
         Dim cashDeals As List(Of String) = Nothing, utfDeals As List(Of String) = Nothing
         Dim januaryJournals As List(Of String) = Nothing, equityDeals As List(Of String) = Nothing
         Dim bondDeals As New List(Of String), bondDealsAfter As New List(Of String)
+        Dim januaryUtf As List(Of String) = Nothing, januaryUtfApproved As Boolean = False, januaryMessages As String() = Nothing
         Dim Shown = Function() Enumerable.Range(0, uc.GridViewTran.RowCount).Select(Function(i) CStr(uc.GridViewTran.GetRowCellValue(i, "DealID"))).ToList()
         OpenTab(uc, "Transaction Approval", Sub()
                                                 uc.DtBizDate.DateTime = New Date(2026, 12, 21)
@@ -424,6 +425,12 @@ Public Class PricingAndCashServiceScreensTests
                                                 uc.DtBizDate.DateTime = New Date(2026, 11, 18)
                                                 uc.CmbCAClass.SelectedIndex = 3
                                                 utfDeals = ListedIn(uc.GridTran, "DealID")
+                                                ' And on 2 Jan 2026, the day campaign CAMPAI01 runs: UTF260102001, approved already.
+                                                Dim seen As Integer = Messages.Count
+                                                uc.DtBizDate.DateTime = New Date(2026, 1, 2)
+                                                januaryUtf = ListedIn(uc.GridTran, "DealID")
+                                                januaryUtfApproved = CBool(uc.GridViewTran.GetRowCellValue(januaryUtf.IndexOf("UTF260102001"), "Approved"))
+                                                januaryMessages = Messages.Skip(seen).ToArray()
                                             End Sub)
         Assert.Equal(New String() {"JVH14A", "JVH14A", "JVH14B", "JVH14B"}, pending.OrderBy(Function(j) j).ToArray())
         Assert.Contains("Dealer ID must be different with Approver ID", Messages)
@@ -440,6 +447,9 @@ Public Class PricingAndCashServiceScreensTests
         Dim approval As DataRow = AppServer.Store.Table("FoAAAApprovalTrn").Select("qEventTrxID = 'BNDC02'").Single()
         Assert.Equal("BND|admin", CStr(approval("ComplianceAssetClass")) & "|" & CStr(approval("ApprovedBy")))
         Assert.Equal({"UTFM5T1", "UTFM5T2"}, utfDeals.OrderBy(Function(d) d).ToArray())
+        Assert.Empty(januaryMessages)
+        Assert.Contains("UTF260102001", januaryUtf)
+        Assert.True(januaryUtfApproved)
         Dim journals As DataRow() = AppServer.Store.Table("BoAAAManualJournalTrn").Select("JournalID IN ('JVH14A', 'JVH14B')")
         Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
     End Sub
