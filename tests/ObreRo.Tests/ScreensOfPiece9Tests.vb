@@ -580,7 +580,7 @@ Public Class ScreensOfPiece9Tests
     End Sub
 
     <Fact>
-    Public Sub UtfCorporateEventLoadsTheDeclaredEventChosenAndPreviewsTheHoldingsAfterIt()
+    Public Sub UtfCorporateEventLoadsTheDeclaredEventChosenPreviewsTheHoldingsAfterItAndBooksThem()
         SignIn()
         Dim ucUTFCorpEvt As New ObreRo.UcUTFCorporateEvt
         Dim openMessages As String() = Nothing
@@ -589,6 +589,7 @@ Public Class ScreensOfPiece9Tests
         Dim tranDesc As String = Nothing
         Dim saveEnabled As Boolean = False
         Dim ratio As String = Nothing, held As String() = Nothing, after As String() = Nothing
+        Dim previewMessages As String() = Nothing, resetTo As String() = Nothing
         Dim validated = Sub(c As Control) GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
         Dim shown = Function(grid As String, columns As String()) CType(Find(Of DevExpress.XtraGrid.GridControl)(ucUTFCorpEvt, grid).DataSource, DataTable).Rows.Cast(Of DataRow) _
                         .Select(Function(r) String.Join(" ", columns.Select(Function(c) If(TypeOf r(c) Is Decimal, CDec(r(c)).ToString("0.##", Globalization.CultureInfo.InvariantCulture), CStr(r(c)))))).OrderBy(Function(x) x).ToArray()
@@ -615,9 +616,15 @@ Public Class ScreensOfPiece9Tests
                     ucUTFCorpEvt.XtraTabCorpEvt.SelectedTabPage = ucUTFCorpEvt.XtraTabPageCorpEvtPreview
                     held = shown("GridControlCurrent", {"qFundCode", "UnitFaceValue"})
                     after = shown("GridControlCorp", {"qFundCode", "PrevUFV", "TranUFV", "Holding", "CostSC"})
+                    previewMessages = Messages.ToArray()
+                    ' Saved, and its transactions generated when asked: the screen is then reset.
+                    ucUTFCorpEvt.XtraTabCorpEvt.SelectedTabPage = ucUTFCorpEvt.XtraTabPageCorpEvtEntry
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(ucUTFCorpEvt, "BtnCorpSave")
+                    resetTo = {declareID.Text, CStr(Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFCorpEvt, "CmbStock").EditValue), Find(Of TextEdit)(ucUTFCorpEvt, "txtRatio").Text}
                 End Sub)
         Assert.Empty(openMessages)
-        Assert.Empty(Messages)
+        Assert.Empty(previewMessages)
         Assert.Equal("UTF001", CStr(stock))
         Assert.Equal("Bonus 1 for 10", remarks)
         Assert.Equal("UTF Bonus Issue", tranDesc)
@@ -626,6 +633,12 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal(1D / 3D, CDec(ratio))
         Assert.Equal({"FUND01 15000", "FUND02 8000", "FUND04 5000"}, held)
         Assert.Equal({"FUND01 15000 5000 20000 16650", "FUND02 8000 2666.66 10666.66 8800", "FUND04 5000 1666.66 6666.66 5400"}, after)
+        Assert.Equal({"Record UTFDEC91 Has Been Suc Saved", "Wish To Gen Corp Evt", "3 of Corporate Event Transaction Generate"}, Messages.ToArray())
+        Assert.Equal({"N", "", "0"}, resetTo)
+        ' The bonus units of each holding are booked as the event's transactions (UB) on the ex-date.
+        Dim booked = AppServer.Store.Table("BoAAAPositionTrn").Select("qUTFDeclareID = 'UTFDEC91'")
+        Assert.Equal({"FUND01 5000", "FUND02 2666.66", "FUND04 1666.66"}, booked.Select(Function(r) CStr(r("qFundCode")) & " " & CDec(r("UnitFaceValue")).ToString("0.##", Globalization.CultureInfo.InvariantCulture)).OrderBy(Function(x) x).ToArray())
+        Assert.All(booked, Sub(r) Assert.Equal("UB 2031-06-09", CStr(r("qTrnCode")) & " " & CDate(r("TradeDate")).ToString("yyyy-MM-dd")))
     End Sub
 
     ''' <summary>Runs the step with the end of day integration marked completed (the company setting the

@@ -606,10 +606,28 @@ Namespace Services
             Return Filtered(New DsProUTFFo.spSimulateIncomeDistributionDataTable, "qStockCode", StockCode, "NewUnitPrice", NewUnitPrice, "qCompanyID", CompanyID)
         End Function
 
+        ''' <summary>
+        ''' Books the event's transactions: each after-event holding sent whose units change (TranUFV)
+        ''' becomes a UTF transaction of the event (qUTFDeclareID) on the ex-date, accounted on the
+        ''' accounting date and settled on the settle date, at the event's price, and the event is then
+        ''' transferred (Uploaded T). The answer is the count of transactions booked; an event booked
+        ''' already books nothing (ErrMsg says so).
+        ''' </summary>
         Public Function TransferUTFCorpEvt(ByVal After As DataTable, ByVal TranCode As String, ByVal Stock As String, ByVal ExDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal MemoEditRemarks As String, ByVal TBasis As Integer, ByVal EvtID As String, ByVal ratio As Decimal, ByVal CalcPrice As String, ByRef ErrMsg As String) As Integer Implements IRadarUTFService.TransferUTFCorpEvt
-            Save(After)
             ErrMsg = ""
-            Return 0
+            If Table("BoAAAPositionTrn").Select().Any(Function(r) r.Table.Columns.Contains("qUTFDeclareID") AndAlso Same(r("qUTFDeclareID"), EvtID)) Then
+                ErrMsg = EvtID & ": generated already"
+                Return 0
+            End If
+            Dim count As Integer = 0
+            For Each held As DataRow In After.Rows
+                If held.RowState = DataRowState.Deleted OrElse Num(held("TranUFV")) = 0 Then Continue For
+                Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("UCE"), "qUTFDeclareID", EvtID, "qMasterID", held("qMasterID"), "qFundCode", held("qFundCode"), "qStockCode", Stock, "qProductType", "UTF", "qTrnCode", TranCode,
+                       "TradeDate", ExDate, "AccDate", AccDate, "PayDate", SettleDate, "CummFV", held("PrevUFV"), "UnitFaceValue", held("TranUFV"), "TranPrice", CDec(Num(CalcPrice)), "SCGrossProceed", held("TranCostSC"), "Remarks", MemoEditRemarks)
+                count += 1
+            Next
+            If count > 0 Then Upsert("aaUTFCorporateEvent", 1, "qUTFDeclareID", EvtID, "Uploaded", "T")
+            Return count
         End Function
 
         Public Sub UpdateaaUTFAttributeSdf(ByVal objUTFAttributeSDFDT As DsProUTFFo.aaUTFAttributeSdfDataTable) Implements IRadarUTFService.UpdateaaUTFAttributeSdf
@@ -674,9 +692,17 @@ Namespace Services
             Save(DTRSPList)
         End Sub
 
+        ''' <summary>Saves the event sent and answers its ID; a new one (declare ID "N" or "L", as the screen
+        ''' marks it in declaration or live mode) gets the next number.</summary>
         Public Function UpdateUTFCorpEvt(ByVal aUTFCorporateEventDataTable As DsProUTFFo.aaUTFCorporateEventDataTable, ByVal NewRec As Boolean) As String Implements IRadarUTFService.UpdateUTFCorpEvt
+            Dim eventID As String = ""
+            For Each evt As DataRow In aUTFCorporateEventDataTable.Rows
+                If evt.RowState = DataRowState.Deleted Then Continue For
+                If evt.RowState = DataRowState.Added AndAlso {"N", "L"}.Contains(Text(evt("qUTFDeclareID"))) Then evt("qUTFDeclareID") = NextNo("UTFDEC")
+                eventID = Text(evt("qUTFDeclareID"))
+            Next
             Save(aUTFCorporateEventDataTable)
-            Return ""
+            Return eventID
         End Function
 
         ''' <summary>The group moves on to the new process date, its sequence starting again at the one given.</summary>
