@@ -88,7 +88,7 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRAGCommChartSdf
         Tab(ucTemp, "Commission Chart", Sub()
                                             Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
-                                            Assert.Equal(New String() {"AGENTC01", "AGENTC02"}, ListedIn(grid, "qAgentComCategory").Where(Function(c) c.StartsWith("AGENTC")).OrderBy(Function(c) c).ToArray())
+                                            Assert.Equal(New String() {"AGENTC01", "AGENTC01", "AGENTC02"}, ListedIn(grid, "qAgentComCategory").Where(Function(c) c.StartsWith("AGENTC")).OrderBy(Function(c) c).ToArray())
                                             Assert.Contains("BND", ListedIn(grid, "qCommAssetClass"))
                                             DeleteListed(ucTemp, grid, "qAgentComCategory", category)
                                             Assert.DoesNotContain(StoreRows("_AgentCommChartSdf"), Function(r) Convert.ToString(r("qAgentComCategory")) = category)

@@ -157,8 +157,10 @@ Public Class UtfScreensTests
     End Sub
 
     ' UTF > UTF Entry: the fund chosen fills its agent, bank account and the agent's running campaign;
-    ' an order with no amount or units is refused; a purchase of a stock for a fund through an agent
-    ' takes its charges, is added to the list and saved, and is listed again.
+    ' the charges are worked out from the agent's commission chart (AGENTC01 rank 1, UTF: 1% on the gross
+    ' amount, charge code CHG02), the campaign (upfront -0.5%, commission 0.25% on the net amount) and
+    ' the upfront tax (MY 8%); an order with no amount or units is refused; a purchase of a stock for a
+    ' fund through an agent takes its charges, is added to the list and saved, and is listed again.
     <Fact>
     Public Sub UtfEntryAddsAPurchaseWithItsChargesAndSavesIt()
         SignIn()
@@ -168,18 +170,26 @@ Public Class UtfScreensTests
         Dim UC As New ObreRo.UcUTFEntry()
         Dim refused As String() = Nothing, chargeCode As String = Nothing, saved As String() = Nothing
         Dim tradeDate As Object = Nothing, relisted As List(Of String) = Nothing, filled As String() = Nothing
+        Dim charges As String() = Nothing, chargeMessages As String() = Nothing
         Dim reference As String = "REF5-" & Guid.NewGuid().ToString("N").Substring(0, 6)
         OpenTab(UC, "UTF Entry", Sub()
                                      Dim tradeDateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpTradeDate")
                                      tradeDate = tradeDateEdit.EditValue
                                      ' On 2 January 2026 FUND01's agent AGT01 runs campaign CAMPAI01.
                                      tradeDateEdit.EditValue = #1/2/2026#
-                                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("UTF5GRW")
+                                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpValueDate").EditValue = #1/2/2026#
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("UTF001")
                                      Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbAccountCode").SetMyValue("FUND01")
                                      filled = {"cmbAgentCode", "cmbBankAccNo", "cmbCampaignCode"}.Select(Function(n) CStr(Find(Of FendarenControls.FendarenLookUpEdit)(UC, n).EditValue)).ToArray()
+                                     Find(Of DevExpress.XtraEditors.CalcEdit)(UC, "calcProceed").EditValue = 10000D
+                                     Press(UC, "btnRefresh")
+                                     charges = {"calcUpfChargeRate", "calcUpfChargeAmt", "txtCpgUpFrontRate", "calcCpgUpfrontAmt", "CalcUpfrontGSTAmt", "txtBaseCommRate", "calcBaseCommAmt", "txtCpgCommRate", "calcCpgCommAmt", "calcNetInvAmt", "txtChargeCode"} _
+                                         .Select(Function(n) Find(Of Control)(UC, n).Text).ToArray()
+                                     chargeMessages = Messages.ToArray()
                                      tradeDateEdit.EditValue = tradeDate
-                                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbAgentCode").SetMyValue("AGT5")
+                                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpValueDate").EditValue = tradeDate
                                      Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbCampaignCode").SetMyValue("N/A")
+                                     Find(Of DevExpress.XtraEditors.CalcEdit)(UC, "calcProceed").EditValue = 0D
                                      Messages.Clear()
                                      Press(UC, "btnAddToGrid")
                                      refused = Messages.ToArray()
@@ -195,14 +205,20 @@ Public Class UtfScreensTests
                                  End Sub)
         Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), CDate(tradeDate))
         Assert.Equal({"AGT01", "BANKAC01", "CAMPAI01"}, filled)
+        ' 10,000 falls in CHG02's second tier (to 20,000: 50 + 1.5%); campaign -0.5% of 10,000; tax 8% of
+        ' 200; commission 1% of 10,000; campaign commission 0.25% of 10,000 - 200 + 50 - 16.
+        Assert.Empty(chargeMessages)
+        Assert.Equal({"1.50%", "200.00", "-0.50%", "(50.00)", "16.00", "1.00%", "100.00", "0.25%", "24.59", "9,834.00", "CHG02"}, charges)
         Assert.Equal({"Both order amount and order units cannot be zero!"}, refused)
-        Assert.Equal("CHG5", chargeCode)
+        Assert.Equal("CHG02", chargeCode)
         Assert.Equal({"Data Successfully Saved."}, saved)
         Dim row = StoreRows("FoUTFPositionTrn", "ThirdPartyRefId = '" & reference & "'").Single()
         Assert.Equal("UP", CStr(row("qTrnCode")))
         Assert.Equal("FUND01", CStr(row("qFundCode")))
         Assert.Equal(5000D, CDec(row("GrossProceed")))
-        Assert.Equal(250D, CDec(row("UpfrontCharge")))
+        ' Out of the campaign, 5,000 is in CHG02's first tier (to 5,000: 20 + 2%).
+        Assert.Equal(120D, CDec(row("UpfrontCharge")))
+        Assert.Equal(50D, CDec(row("BaseCommAmt")))
         Assert.Equal("BANKAC01", CStr(row("qBankAccNo")))
         Assert.Contains(reference, relisted)
         ' Stored as an order of its own, in no order yet and pending approval (the sample company approves

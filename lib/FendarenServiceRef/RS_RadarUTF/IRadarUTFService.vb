@@ -96,7 +96,7 @@ Namespace RS_RadarUTF
         <OperationContract()>
         Function GetUnitTransferByGroupID(ByVal arg0 As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable
         <OperationContract()>
-        Function GetUTFCommisionChargesRate(ByVal DateTime As Date, ByVal Stockcode As String, ByVal Agentcode As String, ByVal FundCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Ovr As Boolean, ByVal calcUpfChargeRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable
+        Function GetUTFCommisionChargesRate(ByVal ValueDate As Date, ByVal FundCode As String, ByVal AgentCode As String, ByVal AccountCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Override As Boolean, ByVal UpfrontRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable
         <OperationContract()>
         Function GetUTFEditingByqTrnCode(ByVal Mode As String) As DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable
         <OperationContract()>

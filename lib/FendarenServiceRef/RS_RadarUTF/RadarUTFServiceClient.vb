@@ -192,8 +192,8 @@ Namespace RS_RadarUTF
             Return Channel.GetUnitTransferByGroupID(arg0)
         End Function
 
-        Public Function GetUTFCommisionChargesRate(ByVal DateTime As Date, ByVal Stockcode As String, ByVal Agentcode As String, ByVal FundCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Ovr As Boolean, ByVal calcUpfChargeRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable Implements IRadarUTFService.GetUTFCommisionChargesRate
-            Return Channel.GetUTFCommisionChargesRate(DateTime, Stockcode, Agentcode, FundCode, CampaignCode, GrossProceed, TrnCode, Ovr, calcUpfChargeRate)
+        Public Function GetUTFCommisionChargesRate(ByVal ValueDate As Date, ByVal FundCode As String, ByVal AgentCode As String, ByVal AccountCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Override As Boolean, ByVal UpfrontRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable Implements IRadarUTFService.GetUTFCommisionChargesRate
+            Return Channel.GetUTFCommisionChargesRate(ValueDate, FundCode, AgentCode, AccountCode, CampaignCode, GrossProceed, TrnCode, Override, UpfrontRate)
         End Function
 
         Public Function GetUTFEditingByqTrnCode(ByVal Mode As String) As DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable Implements IRadarUTFService.GetUTFEditingByqTrnCode

@@ -395,8 +395,86 @@ Namespace Services
             Return Filtered(New DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable)
         End Function
 
-        Public Function GetUTFCommisionChargesRate(ByVal DateTime As Date, ByVal Stockcode As String, ByVal Agentcode As String, ByVal FundCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Ovr As Boolean, ByVal calcUpfChargeRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable Implements IRadarUTFService.GetUTFCommisionChargesRate
-            Return Filtered(New DsProUTFFo.sp_GetCommisionChargesRateDataTable, "qStockCode", Stockcode, "qAgentCode", Agentcode, "qFundCode", FundCode)
+        ''' <summary>
+        ''' The charges of one UTF order, worked out for it (one row). FundCode is the unit trust
+        ''' (qStockCode), AccountCode the portfolio fund dealing in it (qFundCode). A rate is a share of
+        ''' the gross amount (for a unit trust whose UpFrontCalcMethod is not 0, a markup on the amount
+        ''' net of it); amounts are rounded to 2 places.
+        ''' - The commission chart (_AgentCommChartSdf) of the agent's commission category and rank for
+        '''   the unit trust's commission asset class (aaAAASecuritySdf), the latest in force on the value
+        '''   date, gives the commission rate, on the gross amount or, for calculation basis NET, on the
+        '''   amount net of the upfront charges and tax. Without one, sErrMsg says so and the commission
+        '''   is 0.
+        ''' - The chart's charge code (_AgentChargeCodeSdf) gives the upfront charge: the fixed amount and
+        '''   rate of the first tier whose threshold the gross amount doesn't pass (beyond them all, the
+        '''   last tier set), within the code's minimum and maximum. A rate typed over it (Override) takes
+        '''   the tier's rate. Without a charge code (ChargeCode "0") the rate sent is the upfront rate.
+        ''' - The campaign, while it runs on the value date, adds its upfront and commission adjustment
+        '''   rates (the commission one on the campaign's calculation basis).
+        ''' - The upfront charge's tax is the rate of tax code UPF in force for the unit trust's country.
+        ''' A redemption (US) takes no campaign, commission or charge code: its fee is the rate sent, and
+        ''' its tax that of tax code USF; no redemption fee schedule is stored.
+        ''' </summary>
+        Public Function GetUTFCommisionChargesRate(ByVal ValueDate As Date, ByVal FundCode As String, ByVal AgentCode As String, ByVal AccountCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Override As Boolean, ByVal UpfrontRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable Implements IRadarUTFService.GetUTFCommisionChargesRate
+            Dim result As New DsProUTFFo.sp_GetCommisionChargesRateDataTable
+            Dim gross As Decimal = CDec(GrossProceed)
+            Dim markup As Boolean = Num(Desc("UpFrontCalcMethod", "aaUTFSecurityPdf", "qStockCode", FundCode)) <> 0
+            Dim charge = Function(rate As Decimal) Math.Round(If(markup, gross * rate / (1 + rate), gross * rate), 2, MidpointRounding.AwayFromZero)
+            Dim taxRate = Function(taxCode As String) New UtilityService().GetTaxRateByTaxCodeNDate(taxCode, ValueDate, Desc("qCountryID", "aaAAASecuritySdf", "qStockCode", FundCode), AccountCode, FundCode, "")
+            Dim row As DsProUTFFo.sp_GetCommisionChargesRateRow = result.Newsp_GetCommisionChargesRateRow()
+            For Each column As DataColumn In result.Columns
+                row(column) = If(column.DataType Is GetType(String), CObj(""), CObj(0D))
+            Next
+            row("ChargeCode") = "0"
+            row("UpfrontRate") = UpfrontRate
+            If TrnCode = "US" Then
+                row("RedeemRate") = UpfrontRate
+                row("RedeemFeeAmt") = charge(UpfrontRate)
+                row("UpfrontAmount") = row("RedeemFeeAmt")
+                row("UpfrontTax") = Math.Round(charge(UpfrontRate) * taxRate("USF"), 2, MidpointRounding.AwayFromZero)
+            Else
+                Dim category As String = Desc("qAgentComCategory", "_AgentSdf", "qAgentCode", AgentCode)
+                Dim rank As String = Desc("Rank", "_AgentSdf", "qAgentCode", AgentCode)
+                Dim assetClass As String = Desc("qCommAssetClass", "aaAAASecuritySdf", "qStockCode", FundCode)
+                Dim chart As DataRow = Table("_AgentCommChartSdf").Select().Where(Function(r) Matches(r, {"qAgentComCategory", category, "Rank", rank, "qCommAssetClass", assetClass}) AndAlso InRange(r, "EffectiveDate", Date.MinValue, ValueDate)) _
+                    .OrderByDescending(Function(r) CDate(ToType(r("EffectiveDate"), GetType(Date)))).FirstOrDefault()
+                Dim campaign As DataRow = Table("_AgentCampaignSdf").Select().FirstOrDefault(Function(r) Same(r("qCampaignCode"), CampaignCode) AndAlso InRange(r, "StartDate", Date.MinValue, ValueDate) AndAlso Not InRange(r, "EndDate", Date.MinValue, ValueDate.AddDays(-1)))
+                Dim code As DataRow = If(chart Is Nothing OrElse Not chart.Table.Columns.Contains("qChargeCode"), Nothing, Table("_AgentChargeCodeSdf").Select().FirstOrDefault(Function(r) Same(r("qChargeCode"), Text(chart("qChargeCode")))))
+                Dim upfront As Decimal = charge(UpfrontRate)
+                If code IsNot Nothing Then
+                    Dim tiers As Integer() = Enumerable.Range(1, 4).Where(Function(i) Num(code("ThresholdAmt" & i)) > 0).DefaultIfEmpty(1).ToArray()
+                    Dim tier As Integer = tiers.Where(Function(i) gross <= Num(code("ThresholdAmt" & i))).DefaultIfEmpty(tiers.Last()).First()
+                    If Not Override Then row("UpfrontRate") = CDec(Num(code("ChargeRate" & tier)))
+                    upfront = charge(CDec(row("UpfrontRate")))
+                    If gross <> 0 Then
+                        upfront += CDec(Num(code("FixAmt" & tier)))
+                        If Num(code("Maximum")) > 0 Then upfront = Math.Min(upfront, CDec(Num(code("Maximum"))))
+                        upfront = Math.Max(upfront, CDec(Num(code("Minimum"))))
+                    End If
+                    row("ChargeCode") = Text(code("qChargeCode"))
+                End If
+                Dim tax As Decimal = Math.Round(upfront * taxRate("UPF"), 2, MidpointRounding.AwayFromZero)
+                Dim campaignUpfront As Decimal = If(campaign Is Nothing, 0D, charge(CDec(Num(campaign("UpfrontAdjRate")))))
+                ' NET: the amount invested, net of the upfront charges and their tax.
+                Dim base = Function(basis As Object) If(If(Text(basis), "").StartsWith("N", StringComparison.OrdinalIgnoreCase), gross - upfront - campaignUpfront - tax, gross)
+                row("UpfrontAmount") = upfront
+                row("UpfrontTax") = tax
+                row("CpgUpfrontAmt") = campaignUpfront
+                If chart Is Nothing Then
+                    row("sErrMsg") = "No commission chart for agent " & AgentCode & " (" & category & ", rank " & rank & ") for " & assetClass & " on " & Format(ValueDate, "dd-MMM-yyyy") & "."
+                Else
+                    row("CommRate") = CDec(Num(chart("OvrRate")))
+                    row("CommAmount") = Math.Round(base(chart("CalcBasis")) * CDec(row("CommRate")), 2, MidpointRounding.AwayFromZero)
+                End If
+                If campaign IsNot Nothing Then
+                    row("CpfUpfrontRate") = CDec(Num(campaign("UpfrontAdjRate")))
+                    row("CpgCommRate") = CDec(Num(campaign("CommAdjRate")))
+                    row("CpgCommAmt") = Math.Round(base(campaign("CommCalcBasis")) * CDec(row("CpgCommRate")), 2, MidpointRounding.AwayFromZero)
+                End If
+            End If
+            result.Rows.Add(row)
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUTFEditingByqTrnCode(ByVal Mode As String) As DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable Implements IRadarUTFService.GetUTFEditingByqTrnCode
