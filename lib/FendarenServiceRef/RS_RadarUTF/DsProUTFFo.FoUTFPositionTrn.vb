@@ -6,7 +6,7 @@ Namespace RS_RadarUTF
             Inherits FendarenDataTable(Of FoUTFPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("FoUTFPositionTrn", "ApprovedDate", GetType(DateTime), "BankCharges", GetType(Int32), "BaseCommAmt", GetType(Decimal), "BaseCommRate", GetType(Double), "CancelBy", GetType(String), "CancelDate", GetType(DateTime), "CommAdj", GetType(Int32), "CpgCommAmt", GetType(Decimal), "CpgUpFrAmt", GetType(Double), "DealerKeyInBy", GetType(String), "DealerKeyInDate", GetType(DateTime), "EPFTransactionCode", GetType(String), "ErrDesc", GetType(String), "ExchgRateSF", GetType(Double), "ExcludeCost", GetType(Boolean), "ExpSettleDate", GetType(DateTime), "FCNetProceed", GetType(Int32), "FullRedemption", GetType(Boolean), "GrossProceed", GetType(Decimal), "GroupBy", GetType(String), "GroupDate", GetType(DateTime), "GSTAmount", GetType(Decimal), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "Mode", GetType(String), "NetInvAmt", GetType(Double), "NetProceed", GetType(Decimal), "OrderCurr", GetType(String), "OrderExRate", GetType(Double), "OrderProceed", GetType(Decimal), "OrderUnit", GetType(Decimal), "PRSContributeType", GetType(Int32), "qAgentCode", GetType(String), "qApprovalID", GetType(String), "qBankAccNo", GetType(String), "qBreachID", GetType(String), "qCampaignCode", GetType(String), "qChargeCode", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qGroupEmailID", GetType(String), "qOrderBreachID", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "qUTFGroupID", GetType(String), "qUTFOrderID", GetType(String), "qUTFTrnID", GetType(String), "ReconKey", GetType(String), "ReleaseControl", GetType(String), "Remarks", GetType(String), "RptSendStatus", GetType(String), "SettleDate", GetType(DateTime), "SettleGroup", GetType(String), "SettleMethod", GetType(String), "SwitchFee", GetType(Decimal), "SwitchType", GetType(Int32), "SwithcInPerc", GetType(Double), "ThirdPartyRefId", GetType(String), "TradeDate", GetType(DateTime), "TranCost", GetType(Decimal), "TranPrice", GetType(Double), "TransferFee", GetType(Decimal), "TranUnit", GetType(Decimal), "UpfrontCharge", GetType(Int32), "UpfrontRate", GetType(Double), "UpfrontRebate", GetType(Double), "Uploaded", GetType(String), "ValueDate", GetType(DateTime))
+                MyBase.New("FoUTFPositionTrn", "ApprovedDate", GetType(DateTime), "BankCharges", GetType(Decimal), "BaseCommAmt", GetType(Decimal), "BaseCommRate", GetType(Double), "CancelBy", GetType(String), "CancelDate", GetType(DateTime), "CommAdj", GetType(Decimal), "CpgCommAmt", GetType(Decimal), "CpgUpFrAmt", GetType(Double), "DealerKeyInBy", GetType(String), "DealerKeyInDate", GetType(DateTime), "EPFTransactionCode", GetType(String), "ErrDesc", GetType(String), "ExchgRateSF", GetType(Double), "ExcludeCost", GetType(Boolean), "ExpSettleDate", GetType(DateTime), "FCNetProceed", GetType(Decimal), "FullRedemption", GetType(Boolean), "GrossProceed", GetType(Decimal), "GroupBy", GetType(String), "GroupDate", GetType(DateTime), "GSTAmount", GetType(Decimal), "KeyInBy", GetType(String), "KeyInDate", GetType(DateTime), "Mode", GetType(String), "NetInvAmt", GetType(Double), "NetProceed", GetType(Decimal), "OrderCurr", GetType(String), "OrderExRate", GetType(Double), "OrderProceed", GetType(Decimal), "OrderUnit", GetType(Decimal), "PRSContributeType", GetType(Int32), "qAgentCode", GetType(String), "qApprovalID", GetType(String), "qBankAccNo", GetType(String), "qBreachID", GetType(String), "qCampaignCode", GetType(String), "qChargeCode", GetType(String), "qCPCode", GetType(String), "qFundCode", GetType(String), "qGroupEmailID", GetType(String), "qOrderBreachID", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "qUTFGroupID", GetType(String), "qUTFOrderID", GetType(String), "qUTFTrnID", GetType(String), "ReconKey", GetType(String), "ReleaseControl", GetType(String), "Remarks", GetType(String), "RptSendStatus", GetType(String), "SettleDate", GetType(DateTime), "SettleGroup", GetType(String), "SettleMethod", GetType(String), "SwitchFee", GetType(Decimal), "SwitchType", GetType(Int32), "SwithcInPerc", GetType(Double), "ThirdPartyRefId", GetType(String), "TradeDate", GetType(DateTime), "TranCost", GetType(Decimal), "TranPrice", GetType(Double), "TransferFee", GetType(Decimal), "TranUnit", GetType(Decimal), "UpfrontCharge", GetType(Decimal), "UpfrontRate", GetType(Double), "UpfrontRebate", GetType(Double), "Uploaded", GetType(String), "ValueDate", GetType(DateTime))
             End Sub
 
             Public Function NewFoUTFPositionTrnRow() As FoUTFPositionTrnRow
@@ -30,11 +30,11 @@ Namespace RS_RadarUTF
                 End Set
             End Property
 
-            Public Property BankCharges As Integer
+            Public Property BankCharges As Decimal
                 Get
-                    Return GetValue(Of Integer)("BankCharges")
+                    Return GetValue(Of Decimal)("BankCharges")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("BankCharges") = value
                 End Set
             End Property
@@ -75,11 +75,11 @@ Namespace RS_RadarUTF
                 End Set
             End Property
 
-            Public Property CommAdj As Integer
+            Public Property CommAdj As Decimal
                 Get
-                    Return GetValue(Of Integer)("CommAdj")
+                    Return GetValue(Of Decimal)("CommAdj")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("CommAdj") = value
                 End Set
             End Property
@@ -165,11 +165,11 @@ Namespace RS_RadarUTF
                 End Set
             End Property
 
-            Public Property FCNetProceed As Integer
+            Public Property FCNetProceed As Decimal
                 Get
-                    Return GetValue(Of Integer)("FCNetProceed")
+                    Return GetValue(Of Decimal)("FCNetProceed")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("FCNetProceed") = value
                 End Set
             End Property
@@ -588,11 +588,11 @@ Namespace RS_RadarUTF
                 End Set
             End Property
 
-            Public Property UpfrontCharge As Integer
+            Public Property UpfrontCharge As Decimal
                 Get
-                    Return GetValue(Of Integer)("UpfrontCharge")
+                    Return GetValue(Of Decimal)("UpfrontCharge")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("UpfrontCharge") = value
                 End Set
             End Property
