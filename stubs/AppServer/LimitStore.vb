@@ -265,6 +265,14 @@ Public Module LimitStore
             .Select(Function(held) held.OrderBy(Function(r) CDate(ToType(r("HistoryDate"), GetType(Date)))).Last()).ToArray()
     End Function
 
+    ''' <summary>The holdings now of the positions matching the (column, value) pairs: each position's
+    ''' row of the latest date it is stored on (BoAAAPositionMstHst keeps a row a position a date); a
+    ''' row stored without a history date, or without a position, stands alone.</summary>
+    Public Function LatestHoldings(ByVal ParamArray columnValues() As Object) As DataRow()
+        Return StoreRows("BoAAAPositionMstHst", columnValues).Select().GroupBy(Function(r) If(Text(r("qMasterID")) <> "", CObj(Text(r("qMasterID"))), CObj(r))) _
+            .Select(Function(held) held.OrderBy(Function(r) If(IsDBNull(r("HistoryDate")), Date.MinValue, CDate(ToType(r("HistoryDate"), GetType(Date))))).Last()).ToArray()
+    End Function
+
     ''' <summary>
     ''' Pairs the uploaded holdings of the counterparty (BoAAAPHMTempTrn) with the fund's stored
     ''' holding on the value date (AdjUFV: each holding's last BoAAAPositionMstHst row on or before it,

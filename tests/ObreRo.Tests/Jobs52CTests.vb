@@ -33,8 +33,8 @@ Public Class Jobs52CTests
     End Sub
 
     ' PORTFOLIO > Ad Hoc SOD EOD Process with the script that runs the day's transactions
-    ' (pdcAAATrnProc): a pool fund allocation stored Pending (P8STK2) stops the run for a question;
-    ' answered No, nothing is run.
+    ' (pdcAAATrnProc): a pool trade not allocated yet (Pending: the sample pool fund FUND01's dealt
+    ' orders of 1155, 5347 and 5819) stops the run for a question; answered No, nothing is run.
     <Fact>
     Public Sub TransactionProcessingAsksFirstWhileAPoolAllocationIsPending()
         SignIn()

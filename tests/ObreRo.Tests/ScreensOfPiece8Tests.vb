@@ -735,33 +735,86 @@ Public Class ScreensOfPiece8Tests
 
     ' ---- Equity: pool fund allocation ----
 
+    ' EQUITY > Pool Fund Allocation: the pool is the funds following a strategy, FUND01 and, for this
+    ' test, a second fund (cash 55,000), both in fund group GRP01. FUND01's order of a stock of its own,
+    ' 2,000 bought at 10.00 with 40 of brokerage (net 20,040), is listed Pending against the pool's
+    ' cash of 200,000 (10.02%). Allocate lists that trade; the sub-pool GRP01 (2 funds) takes the 2,000
+    ' units; each fund takes 10.02% of its cash at 10.02 a unit: FUND01 1,450 (net 14,529), the second
+    ' fund 550 (net 5,511), and the trade shows Allocated. Redoing it takes the allocation back only
+    ' when confirmed.
     <Fact>
-    Public Sub PoolFundAllocationListsTheTradesAndTakesBackAnAllocationOnlyWhenConfirmed()
+    Public Sub PoolFundAllocationSplitsAPoolTradeOverThePoolsFundsAndTakesItBackOnlyWhenConfirmed()
         SignIn()
-        Dim ucTemp As New UcRSPFAllocation
-        Tab(ucTemp, "Pool Fund Allocation", Sub()
-                                                 Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridTrade")
-                                                 Assert.Equal(New String() {"P8STK1", "P8STK2"}, ListedIn(grid, "qStockCode").ToArray())
-                                                 Assert.Equal(New String() {"Allocated", "Pending"}, ListedIn(grid, "AlloStatus").ToArray())
-                                                 ' The pool's cash: the start-of-day cash of its fund, FUND01 (strategy GROWTH).
-                                                 Assert.Equal("145,000.00", Find(Of Control)(ucTemp, "TxtTotalPoolCash").Text)
-                                                 Assert.Equal("145,000.00", Find(Of Control)(ucTemp, "TxtTotalCashAvailable").Text)
-                                                 Assert.Equal("100 %", Find(Of Control)(ucTemp, "TxtCashBalPct").Text)
-                                                 Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                 Dim action As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit = grid.RepositoryItems.OfType(Of DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)().First()
-                                                 Dim raise As MethodInfo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                                 ' Redoing an allocated buy: answered No, the allocation stays.
-                                                 view.FocusedRowHandle = 0
-                                                 Answers.Enqueue(DialogResult.No)
-                                                 raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
-                                                 Assert.Equal("Allocated", ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus")(0))
-                                                 ' Answered Yes, it is taken back and the list reloads.
-                                                 view.FocusedRowHandle = 0
-                                                 Answers.Enqueue(DialogResult.Yes)
-                                                 raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
-                                                 Assert.Contains("All allocation of this row has been deleted.", Messages)
-                                                 Assert.Equal(New String() {"Pending", "Pending"}, ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus").ToArray())
-                                             End Sub)
+        Dim stock As String = "PA" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpperInvariant()
+        Dim fund As String = "PF" & stock.Substring(2), trade As String = "T" & stock
+        AppServer.Store.Insert("aaAAASecuritySdf", "qStockCode", stock, "StockName", "Pool allocation test equity", "qProductType", "EQT", "StockCurrency", "MYR", "Exchange", "KLSE", "Inactive", "0")
+        AppServer.Store.Insert("aaAAAFundSdf", "qFundCode", fund, "FundName", "Pool allocation test fund", "FundCurrency", "MYR", "qStrategyCode", "GROWTH", "Inactive", "0")
+        AppServer.Store.Insert("aaAAAFundGrpAssignSdf", "qFundGrpCode", "GRP01", "qFundCode", fund)
+        AppServer.Store.Insert("sp_GenRCSODCashAvailable", "qFundCode", fund, "CashAvailable", 55000)
+        AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", trade, "qOrderID", trade, "OrderGrpID", "G" & stock, "qFundCode", "FUND01", "qStockCode", stock, "qTrnCode", "SP", "TradeDate", New Date(2026, 12, 10),
+                               "SettleDate", New Date(2026, 12, 14), "OrderQty", 2000, "OrderPrice", 10, "AlloQty", 2000, "AlloPrice", 10, "GrossProceed", -20000, "BrokerageFee", 40, "NetProceed", -20040, "ExchgRateSF", 1, "Uploaded", "A")
+        Dim summary As DataRow = Nothing, allocated As String = Nothing, kept As String = Nothing, takenBack As String = Nothing
+        Dim listed As List(Of String) = Nothing, subPools As String() = Nothing, cashPct As String = Nothing, shares As String() = Nothing
+        Try
+            Dim ucTemp As New UcRSPFAllocation
+            Tab(ucTemp, "Pool Fund Allocation", Sub()
+                                                     Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridTrade")
+                                                     Dim rowOf = Function() ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "qStockCode").IndexOf(stock)
+                                                     summary = CType(grid.DataSource, DataTable).Rows(rowOf())
+                                                     Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                     Dim action As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit = grid.RepositoryItems.OfType(Of DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)().First()
+                                                     Dim raise As MethodInfo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                     WhenShown(Of FormRSPoolOrderAllocationList)(
+                                                         Sub(list)
+                                                             listed = ListedIn(Find(Of GridControl)(list, "GridTranList"), "qStkTrnID")
+                                                             WhenShown(Of FormRSPoolSubPoolAllocation)(
+                                                                 Sub(subPool)
+                                                                     Dim pools As GridControl = Find(Of GridControl)(subPool, "GridFundGrp")
+                                                                     subPools = CType(pools.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r("qFundGrpCode"), r("FundCount"), CDbl(r("CashAvailable")))).ToArray()
+                                                                     CType(pools.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Allocation", 2000)
+                                                                     WhenShown(Of FormRSPoolAllocationManual)(
+                                                                         Sub(manual)
+                                                                             cashPct = Find(Of Control)(manual, "TxtCashPct").Text
+                                                                             Answers.Enqueue(DialogResult.Yes)
+                                                                             Press(manual, "BtnOverwrite")
+                                                                         End Sub)
+                                                                     Press(subPool, "BtnAllocate")
+                                                                 End Sub)
+                                                             Press(list, "BtnAllocate")
+                                                         End Sub)
+                                                     view.FocusedRowHandle = rowOf()
+                                                     raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
+                                                     shares = StoreRows("PoolFundAllocation").Where(Function(r) Convert.ToString(r("qStockCode")) = stock).OrderBy(Function(r) Convert.ToString(r("qFundCode")) <> "FUND01") _
+                                                         .Select(Function(r) String.Join("/", r("qFundCode"), r("TranType"), CDbl(r("AlloQty")), CDbl(r("GrossProceed")), CDbl(r("Expenses")), CDbl(r("NetProceed")))).ToArray()
+                                                     allocated = ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus")(rowOf())
+                                                     ' Redoing the allocated buy: answered No, the allocation stays.
+                                                     view.FocusedRowHandle = rowOf()
+                                                     Answers.Enqueue(DialogResult.No)
+                                                     raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
+                                                     kept = ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus")(rowOf())
+                                                     ' Answered Yes, it is taken back and the list reloads.
+                                                     view.FocusedRowHandle = rowOf()
+                                                     Answers.Enqueue(DialogResult.Yes)
+                                                     raise.Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(0))})
+                                                     takenBack = ListedIn(Find(Of GridControl)(ucTemp, "GridTrade"), "AlloStatus")(rowOf())
+                                                 End Sub)
+        Finally
+            For Each row As DataRow In StoreRows("PoolFundAllocation").Where(Function(r) Convert.ToString(r("qStockCode")) = stock).Concat(StoreRows("FoEqtPositionTrn").Where(Function(r) Convert.ToString(r("qStkTrnID")) = trade)) _
+                .Concat(StoreRows("aaAAAFundGrpAssignSdf").Concat(StoreRows("sp_GenRCSODCashAvailable")).Concat(StoreRows("aaAAAFundSdf")).Where(Function(r) Convert.ToString(r("qFundCode")) = fund)) _
+                .Concat(StoreRows("aaAAASecuritySdf").Where(Function(r) Convert.ToString(r("qStockCode")) = stock)).ToArray()
+                row.Table.Rows.Remove(row)
+            Next
+        End Try
+        Assert.Equal({"BUY", "Pending", "2000", "10", "20040", "40", "200000", "10.02", "1"}, {summary("qTrnCode"), summary("AlloStatus"), summary("SecuredQty"), summary("AvgPrice"), summary("TotalNetProceed"), summary("TotalExpenses"), summary("CashAvailable"), summary("AlloCashPct"), summary("TradeCountMarket")}.Select(Function(v) Convert.ToString(CObj(If(TypeOf v Is Decimal, CDec(v).ToString("0.######", Globalization.CultureInfo.InvariantCulture), v)))).ToArray())
+        Assert.Equal({trade}, listed.ToArray())
+        Assert.Equal({"GRP01/2/200000"}, subPools)
+        Assert.Equal(10.02, CDbl(cashPct))
+        Assert.Contains("Allocation Completed Successfully.", Messages)
+        Assert.Equal({"FUND01/BUY/1450/14500/29/14529", fund & "/BUY/550/5500/11/5511"}, shares)
+        Assert.Equal("Allocated", allocated)
+        Assert.Equal("Allocated", kept)
+        Assert.Contains("All allocation of this row has been deleted.", Messages)
+        Assert.Equal("Pending", takenBack)
     End Sub
 
     ' ---- helpers ----

@@ -134,14 +134,19 @@ Public Class ServerOperationsCTests
         Assert.Equal("C", CStr(AppServer.Store.Table("FoUTFPositionTrn").Select("qUTFTrnID = '" & id & "'").Single()("Uploaded")))
     End Sub
 
-    ' EQUITY > Order (multi fund) > Pool Order > Withdrawal: a full withdrawal of a fund sells all its
-    ' holdings, and the pool's order summary lists the sells; withdrawn again, the fund's orders are
-    ' replaced once the overwrite is confirmed, not doubled.
+    ' EQUITY > Order (multi fund) > Pool Order > Withdrawal: a full withdrawal of a fund sells what it
+    ' holds (its position on the latest date held, 1,500), at the stock's last price (2.50), and the
+    ' pool's order summary lists the sells; withdrawn again, the fund's orders are replaced once the
+    ' overwrite is confirmed, not doubled.
     <Fact>
     Public Sub FullWithdrawalOfAFundListsItsHoldingsSoldInThePoolOrders()
         SignIn()
         Dim fund As String = Unique("WF"), stock As String = Unique("WS")
-        AppServer.Store.Insert("PoolRTCFundView", "qFundCode", fund, "qStockCode", stock, "UnitFaceValue", 1000, "PriceCurr", 2.5)
+        For Each held In {New With {.Day = New Date(2026, 12, 1), .Units = 1000}, New With {.Day = New Date(2026, 12, 8), .Units = 1500}}
+            AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", "M" & fund, "qFundCode", fund, "qStockCode", stock, "qProductType", "EQT", "HistoryDate", held.Day, "UnitFaceValue", held.Units, "CostSC", held.Units * 2)
+        Next
+        AppServer.Store.Insert("aaAAAPriceSdf", "PriceDate", New Date(2026, 12, 1), "qStockCode", stock, "Price", 2.4)
+        AppServer.Store.Insert("aaAAAPriceSdf", "PriceDate", New Date(2026, 12, 8), "qStockCode", stock, "Price", 2.5)
         Dim summary As DataTable = Nothing
         Dim uc As New ObreRo.UcRSOrderMultiFund
         OpenTab(uc, "Order", Sub()
@@ -164,8 +169,8 @@ Public Class ServerOperationsCTests
         Assert.Equal({"Withdrawal Order(s) Generated.", "Withdrawal Orders for Fund: " & fund & " has been generated, do you want to overwrite it?" & vbCrLf & "This will reset all allocation details.", "Withdrawal Order(s) Generated."}, Messages.ToArray())
         Dim sold As DataRow = summary.Select("qStockCode = '" & stock & "'").Single()
         Assert.Equal("Sell", CStr(sold("TranType")))
-        Assert.Equal(1000D, CDec(sold("OrderQty")))
-        Assert.Equal(2500D, CDec(sold("GrossProceed")))
+        Assert.Equal(1500D, CDec(sold("OrderQty")))
+        Assert.Equal(3750D, CDec(sold("GrossProceed")))
     End Sub
 
     ' CASH > Capital Transaction: an injection's sales charge is its amount at the charge rate, and

@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of PoolFundCashAvailable_ListingRow)
 
             Public Sub New()
-                MyBase.New("PoolFundCashAvailable_Listing", "qFundCode", GetType(String), "FundName", GetType(String), "CashAvailable", GetType(String))
+                MyBase.New("PoolFundCashAvailable_Listing", "qFundCode", GetType(String), "FundName", GetType(String), "CashAvailable", GetType(Decimal), "AlloCashPct", GetType(Decimal), "ExchangeRate", GetType(Decimal), "AlloQty", GetType(Decimal), "AlloPrice", GetType(Decimal), "GrossProceed", GetType(Decimal), "Expenses", GetType(Decimal), "NetProceed", GetType(Decimal), "NetProceedFC", GetType(Decimal), "TranType", GetType(String))
             End Sub
 
             Public Function NewPoolFundCashAvailable_ListingRow() As PoolFundCashAvailable_ListingRow

@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of PoolFundCashAvailable_Listing_SellRow)
 
             Public Sub New()
-                MyBase.New("PoolFundCashAvailable_Listing_Sell", "qFundCode", GetType(String), "FundName", GetType(String), "CurrentHolding", GetType(Decimal))
+                MyBase.New("PoolFundCashAvailable_Listing_Sell", "qFundCode", GetType(String), "FundName", GetType(String), "CurrentHolding", GetType(Decimal), "AlloCashPct", GetType(Decimal), "ExchangeRate", GetType(Decimal), "AlloQty", GetType(Decimal), "AlloPrice", GetType(Decimal), "GrossProceed", GetType(Decimal), "Expenses", GetType(Decimal), "NetProceed", GetType(Decimal), "NetProceedFC", GetType(Decimal), "TranType", GetType(String))
             End Sub
 
             Public Function NewPoolFundCashAvailable_Listing_SellRow() As PoolFundCashAvailable_Listing_SellRow

@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of sp_PoolSubPoolAllocationRow)
 
             Public Sub New()
-                MyBase.New("sp_PoolSubPoolAllocation", "Allocation", GetType(String), "CashAvailable", GetType(String), "FundCount", GetType(String), "FundGrpName", GetType(String), "TotalWithdrawal", GetType(String), "qFundGrpCode", GetType(String))
+                MyBase.New("sp_PoolSubPoolAllocation", "Allocation", GetType(Double), "CashAvailable", GetType(Double), "FundCount", GetType(String), "FundGrpName", GetType(String), "TotalWithdrawal", GetType(String), "qFundGrpCode", GetType(String))
             End Sub
 
             Public Function Newsp_PoolSubPoolAllocationRow() As sp_PoolSubPoolAllocationRow

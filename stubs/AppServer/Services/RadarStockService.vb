@@ -22,11 +22,6 @@ Namespace Services
             Return PoolOrders(Function(order) Same(order("Withdrawal"), True) AndAlso Same(order("qFundCode"), FundCode)).Length > 0
         End Function
 
-        Public Function CheckPendingPoolAllocationCount() As Integer Implements IRadarStockService.CheckPendingPoolAllocationCount
-            ' The pool fund trades not allocated yet (their allocation summary Pending).
-            Return Listing("PoolFundAllocationSummary", "AlloStatus", "Pending").Rows.Count
-        End Function
-
         Public Sub ClearOutdatedManualEvent(ByVal LstBoBizDate As Date) Implements IRadarStockService.ClearOutdatedManualEvent
             ' Plain stand-in: clearing the corporate events obtained from the exchange's announcement
             ' file goes with their import (ImportManualEventDec), the real server's processing of an
@@ -61,18 +56,6 @@ Namespace Services
             Delete("aaAAASecurityMarginCatSdf", "HistoryDate", HistoryDate, "qStockCode", qStockCode, "StockCategory", StockCategory, "Currency", Currency)
         End Sub
 
-        ''' <summary>Takes back the allocations of the stock's buy (SP) or sell (SS) trades: the summary row of the stock
-        ''' and trade code shows as allocated no more.</summary>
-        Public Sub DeletePoolAllocationByStock_TrnCode(ByVal Stock As String, ByVal SS As String) Implements IRadarStockService.DeletePoolAllocationByStock_TrnCode
-            Dim summary As DataTable = Table("PoolFundAllocationSummary")
-            SyncLock summary
-                For Each row As DataRow In summary.Rows
-                    If row.RowState = DataRowState.Deleted OrElse Not Same(row("qStockCode"), Stock) Then Continue For
-                    If (Convert.ToString(row("qTrnCode")).ToUpper() = "BUY") = (SS = "SP") Then row("AlloStatus") = "Pending"
-                Next
-            End SyncLock
-        End Sub
-
         Public Sub DeleteStrategyOrders() Implements IRadarStockService.DeleteStrategyOrders
             ' The orders generated for the strategies (all but the withdrawal orders).
             DeletePoolOrders(Function(order) Not Same(order("Withdrawal"), True))
@@ -97,9 +80,12 @@ Namespace Services
         End Sub
 
         Public Sub GenerateAdhocSellOrder(ByVal ChkCmbStrategy As String, ByVal StockCode As String, ByVal SellQtyAmt As Double, ByVal SellQty As Double) Implements IRadarStockService.GenerateAdhocSellOrder
-            ' Each fund holding the stock sells the same share (SellQty) of its units, at its holding's price.
-            For Each holding As DataRow In Listing("PoolRTCFundView", "qStockCode", StockCode).Rows
-                AddPoolOrder(Text(holding("qFundCode")), StockCode, -SellQty * Val(Text(holding("UnitFaceValue"))), Val(Text(holding("PriceCurr"))), False)
+            ' Each fund of the strategies holding the stock sells the same share (SellQty) of its units, at
+            ' the stock's last price (GetPoolRTCFundView).
+            For Each fund As DataRow In FundsOf("S", ChkCmbStrategy)
+                For Each holding As DataRow In GetPoolRTCFundView(Text(fund("qFundCode"))).Rows.Cast(Of DataRow).Where(Function(r) Same(r("qStockCode"), StockCode))
+                    AddPoolOrder(Text(fund("qFundCode")), StockCode, -SellQty * Val(Text(holding("UnitFaceValue"))), Val(Text(holding("PriceCurr"))), False)
+                Next
             Next
         End Sub
 
@@ -143,8 +129,8 @@ Namespace Services
         End Sub
 
         Public Sub GenerateFullWithdrawalOrders(ByVal FundCode As String) Implements IRadarStockService.GenerateFullWithdrawalOrders
-            ' The fund sells all its holdings, each at its price: withdrawal orders.
-            For Each holding As DataRow In Listing("PoolRTCFundView", "qFundCode", FundCode).Rows
+            ' The fund sells all its equity holdings, each at the stock's last price (GetPoolRTCFundView): withdrawal orders.
+            For Each holding As DataRow In GetPoolRTCFundView(FundCode).Rows
                 AddPoolOrder(FundCode, Text(holding("qStockCode")), -Val(Text(holding("UnitFaceValue"))), Val(Text(holding("PriceCurr"))), True)
             Next
         End Sub
@@ -226,7 +212,8 @@ Namespace Services
         End Function
 
         Public Function GetCurrentHolding(ByVal FundCode As String, ByVal StockCode As String) As Double Implements IRadarStockService.GetCurrentHolding
-            Return SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", FundCode, "qStockCode", StockCode)
+            ' The fund's holding of the stock: its positions' units on the latest date each is held.
+            Return LatestHoldings("qFundCode", FundCode, "qStockCode", StockCode).Sum(Function(r) Num(r("UnitFaceValue")))
         End Function
 
         Public Function GetCurrentPurchaseLevel(ByVal DtTradeDate As Date) As Double Implements IRadarStockService.GetCurrentPurchaseLevel
@@ -347,10 +334,6 @@ Namespace Services
             Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qFundCode", KeyOrAll(qFundCode), "qStockCode", qStockCode, "qCPCode", KeyOrAll(CounterParty))
         End Function
 
-        Public Function GetFoEqtPositionTrnByMultipleStkTrnID(ByVal SelectedTranList As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByMultipleStkTrnID
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
-        End Function
-
         Public Function GetFoEqtPositionTrnByOrdGrpID_OmnibusFundGrpCode(ByVal qBlockID As String, ByVal qFundCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByOrdGrpID_OmnibusFundGrpCode
             Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qFundCode", KeyOrAll(qFundCode))
         End Function
@@ -383,10 +366,6 @@ Namespace Services
 
         Public Function GetFoEqtPositionTrnHstByqStkTrnID(ByVal qAllocationID As String) As DsProEqtFo.FoEqtPositionTrnHstDataTable Implements IRadarStockService.GetFoEqtPositionTrnHstByqStkTrnID
             Return ListRows(New DsProEqtFo.FoEqtPositionTrnHstDataTable)
-        End Function
-
-        Public Function GetFoEqtPositionTrnPoolAllocationList(ByVal StockCode As String, ByVal TransactionType As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnPoolAllocationList
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStockCode", KeyOrAll(StockCode))
         End Function
 
         Public Function GetFoEqtPriceAlertSdfByUser(ByVal U_ID As String) As DsProEqtFo.FoEqtPriceAlertSdfDataTable Implements IRadarStockService.GetFoEqtPriceAlertSdfByUser
@@ -672,7 +651,7 @@ Namespace Services
                 If IsDBNull(row("OmnibusGrp")) Then row("OmnibusGrp") = If(Table("aaAAAFundGrpAssignSdf").Select().Where(Function(r) Same(r("qFundCode"), fundCode)).Select(Function(r) Text(r("qFundGrpCode"))).FirstOrDefault(Function(g) Same(Find("FundGrpType", "aaAAAFundGrpSdf", "qFundGrpCode", g), "OMNIBUS")), "N/A")
                 row("FundValue") = LatestNav(fundCode)
                 row("ERate") = If(Num(row("ExchgRateSF")) = 0, 1, Num(row("ExchgRateSF")))
-                row("CurrentHolding") = SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", fundCode, "qStockCode", Text(row("qStockCode")))
+                row("CurrentHolding") = GetCurrentHolding(fundCode, Text(row("qStockCode")))
                 row("Quantity") = If(allocated, Num(row("AlloQty")), Num(row("OrderQty")))
                 If Num(row("OrderCost")) = 0 Then row("OrderCost") = Num(row("OrderQty")) * Num(row("OrderPrice"))
                 If Num(row("VWAP")) = 0 Then row("VWAP") = Num(row("AlloPrice"))
@@ -690,10 +669,6 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetPoolFundAllocationSummary() As DsProEqtFo.PoolFundAllocationSummaryDataTable Implements IRadarStockService.GetPoolFundAllocationSummary
-            Return ListRows(New DsProEqtFo.PoolFundAllocationSummaryDataTable)
-        End Function
-
         ' The pool's cash: the cash available of the funds that follow a strategy (the pool orders' funds;
         ' the pool's name, arg0, names no stored strategy). The pool cash (arg1 0) and the cash balance
         ' (arg1 1) are the same figure: the start-of-day cash available is the only cash the store holds.
@@ -701,20 +676,8 @@ Namespace Services
             Return FundsOf("S", arg0).Sum(Function(f) GetFundCashAvailable(Text(f("qFundCode")), ""))
         End Function
 
-        Public Function GetPoolFundCashAvailableListing(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing
-            Return ListRows(New DsProEqtFo.PoolFundCashAvailable_ListingDataTable)
-        End Function
-
-        Public Function GetPoolFundCashAvailableListing_Sell(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing_Sell
-            Return ListRows(New DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable, "qStockCode", KeyOrAll(StockCode))
-        End Function
-
         Public Function GetPoolRTCCurrentHolding(ByVal qFundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetPoolRTCCurrentHolding
-            Return SumOf("BoAAAPositionMstHst", "UnitFaceValue", "qFundCode", qFundCode, "qStockCode", Sec)
-        End Function
-
-        Public Function GetPoolRTCFundView(ByVal FundCode As String) As DsProEqtFo.PoolRTCFundViewDataTable Implements IRadarStockService.GetPoolRTCFundView
-            Return ListRows(New DsProEqtFo.PoolRTCFundViewDataTable, "qFundCode", KeyOrAll(FundCode))
+            Return CDec(GetCurrentHolding(qFundCode, Sec))
         End Function
 
         Public Function GetPriceAlertView(ByVal FundCode As String, ByVal arg1 As Boolean, ByVal U_ID As String) As DsProEqtFo.sp_GetPriceAlertViewDataTable Implements IRadarStockService.GetPriceAlertView
@@ -722,8 +685,9 @@ Namespace Services
         End Function
 
         Public Function GetRadarStockOrderByFund_View(ByVal FundCode As String) As DataTable Implements IRadarStockService.GetRadarStockOrderByFund_View
-            ' The fund's equity holdings, one row a stock, ready for an order: holding, weight in the
-            ' fund's NAV at the last price, veto, and blank order figures.
+            ' The fund's equity holdings, one row a stock, ready for an order: holding (each position on
+            ' the latest date it is held), weight in the fund's NAV at the last price, veto, and blank
+            ' order figures.
             Dim result As New DataTable("RadarStockOrderByFund")
             For Each column As String In {"qStockCode", "StockName", "StockCurrency", "Veto", "BuySell"}
                 result.Columns.Add(column, GetType(String))
@@ -734,7 +698,7 @@ Namespace Services
             result.Columns.Add("TradeDate", GetType(Date))
             result.Columns.Add("SettleDate", GetType(Date))
             Dim nav As Double = LatestNav(FundCode)
-            Dim held = Table("BoAAAPositionMstHst").Select().Where(Function(r) Same(r("qFundCode"), FundCode) AndAlso Text(Find("qProductType", "aaAAASecuritySdf", "qStockCode", Text(r("qStockCode")))) = "EQT").GroupBy(Function(r) Text(r("qStockCode")))
+            Dim held = LatestHoldings("qFundCode", If(FundCode, "")).Where(Function(r) Text(Find("qProductType", "aaAAASecuritySdf", "qStockCode", Text(r("qStockCode")))) = "EQT").GroupBy(Function(r) Text(r("qStockCode")))
             For Each stock In held
                 Dim holding As Double = stock.Sum(Function(r) Num(r("UnitFaceValue")))
                 Dim stockCode As String = stock.Key
@@ -780,10 +744,6 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetSubPoolFundAllocationView(ByVal StockCode As String, ByVal BuySell As String) As DsProEqtFo.sp_PoolSubPoolAllocationDataTable Implements IRadarStockService.GetSubPoolFundAllocationView
-            Return ListRows(New DsProEqtFo.sp_PoolSubPoolAllocationDataTable, "qStockCode", KeyOrAll(StockCode))
-        End Function
-
         ' For a buy, the pool's cash (GetPoolFundCashAvailable); for a sell, what the pool's funds hold of the stock.
         Public Function GetSubPoolFundCashAvailableOrHolding(ByVal StockCode As String, ByVal BuySell As String) As Decimal Implements IRadarStockService.GetSubPoolFundCashAvailableOrHolding
             If Not String.Equals(BuySell, "SELL", StringComparison.OrdinalIgnoreCase) Then Return GetPoolFundCashAvailable("", 0, "")
@@ -822,16 +782,6 @@ Namespace Services
             Next
             Return True
         End Function
-
-        Public Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal arg2 As String, ByVal ExchangeRate As Double) As Boolean Implements IRadarStockService.SaveRTCAllocation
-            Save(tableValue)
-            Return True
-        End Function
-
-        Public Sub UpdateAllocatedPoolTradeByMultipleStkTrnID(ByVal SelectedTranList As String) Implements IRadarStockService.UpdateAllocatedPoolTradeByMultipleStkTrnID
-            ' Plain stand-in: marking the pool trades allocated is the real server's own step of its pool
-            ' allocation, kept in its own columns of the trades; none of the tables here holds that mark.
-        End Sub
 
         Public Sub UpdateBoEqtEvtDeclareManualTrn(ByVal DT As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable) Implements IRadarStockService.UpdateBoEqtEvtDeclareManualTrn
             Save(DT)
