@@ -79,12 +79,18 @@ Namespace Services
                 row("AlloCashPct") = If(cashOrHolding = 0, 0, Math.Round(If(side = "BUY", net, units) / cashOrHolding, 6) * 100)
                 row("TradeCountMarket") = trades.Count().ToString()
                 row("TradeCountRTC") = PoolOrders(Function(order) Same(order("qStockCode"), stockCode) AndAlso Same(order("TranType"), side)).Length.ToString()
-                row("TradeDate") = trades.Max(Function(r) CDate(ToType(r("TradeDate"), GetType(Date))))
-                row("SettleDate") = trades.Where(Function(r) r.Table.Columns.Contains("SettleDate") AndAlso Not IsDBNull(r("SettleDate"))).Select(Function(r) CDate(ToType(r("SettleDate"), GetType(Date)))).DefaultIfEmpty(CDate(row("TradeDate"))).Max()
+                row("TradeDate") = LastDate(trades, "TradeDate")
+                row("SettleDate") = LastDate(trades, "SettleDate")
                 result.Rows.Add(row)
             Next
             result.AcceptChanges()
             Return result
+        End Function
+
+        ''' <summary>The trades' latest date in the column (none where none is stored).</summary>
+        Private Shared Function LastDate(ByVal trades As IEnumerable(Of DataRow), ByVal column As String) As Object
+            Dim dates As Date() = trades.Where(Function(r) r.Table.Columns.Contains(column) AndAlso Not IsDBNull(r(column))).Select(Function(r) CDate(ToType(r(column), GetType(Date)))).ToArray()
+            Return If(dates.Length = 0, CObj(DBNull.Value), dates.Max())
         End Function
 
         Public Function CheckPendingPoolAllocationCount() As Integer Implements IRadarStockService.CheckPendingPoolAllocationCount
