@@ -420,15 +420,39 @@ Namespace Services
         End Sub
 
         Public Sub SaveIRSTrn(ByVal DTIRS As DataTable, ByVal GetIRSDerType As String, ByVal StockCode As String, ByVal TrnCode As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal PayDate As Date, ByVal MaturityDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal PurchaseDate As Date, ByVal CPCode As String, ByVal SettCurr As String, ByVal FixedRate As Decimal, ByVal ExcelBasis As Integer, ByVal Frequency As String, ByVal FloatIndex As String, ByVal FloatRate As Decimal, ByVal LCDFloatRate As Decimal, ByVal Remarks As String, ByVal ValCode As String, ByVal CRate As Decimal, ByVal CSwapRate As Decimal, ByVal CLCDRate As Decimal, ByVal CLCDSwapRate As Decimal, ByVal CFloatIndex As String, ByVal CSwapFloatIndex As String, ByVal IntInAdv As Boolean, ByVal TrnID As String) Implements IProcessingService.SaveIRSTrn
+            ' An opening (IO) of a swap or FRA: each fund row becomes a holding of its own (its units, the fixed rate, the
+            ' first period from LCD to NCD at the float rate given, the day count and frequency), listed among the swap
+            ' deals under one deal ID (the one edited when TrnID names it), as the holding list, Fixing, Close, List
+            ' Transaction and Reverse read them.
             ' A fixing (II) or close (IC) of swap holdings: each fund row is listed among the swap deals as an event of its
             ' own; a fixing moves the holding on to the coupon period sent (the screen sends the next period as LCD and
             ' NCD) at the float rate fixed, a close takes the units closed off the holding, which leaves once none are
-            ' left. Other deals' rows (an opening's) are kept as sent.
+            ' left. Other deals' rows (a currency swap's) are kept as sent.
+            Const holdings As String = "pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"
+            If TrnCode = "IO" Then
+                Dim sent As Func(Of DataRow, String, Object) = Function(r, c) If(DTIRS.Columns.Contains(c), r(c), Nothing)
+                Dim dealID As String = If(String.IsNullOrEmpty(TrnID), NextNo("IRST"), TrnID)
+                For Each row As DataRow In DTIRS.Rows
+                    If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                    Dim masterID As String = If(Text(sent(row, "MasterBuyID")), "")
+                    If masterID = "" Then masterID = NextNo("IRSM")
+                    Upsert(holdings, 1, "qMasterID", masterID, "ParcelID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "DerType", GetIRSDerType, "StockCurrency", SettCurr,
+                           "UnitFaceValue", row("UnitFaceValue"), "CummFV", row("UnitFaceValue"), "FixedRate", sent(row, "TranPrice"), "WSPrice", FixedRate, "TranPrice", sent(row, "TranPrice"),
+                           "PurchaseYTM", FloatRate, "ValueYTM", FloatRate, "FloatIndex", FloatIndex, "DayCountBasis", ExcelBasis, "Frequency", Frequency, "PurchaseDate", PurchaseDate,
+                           "LCD", LCD, "NCD", NCD, "MaturityDate", MaturityDate, "ValCode", ValCode, "MarketValue", 0, "Adjustment", 0, "SCNetProceed", 0, "WSProfit", sent(row, "WSProfit"),
+                           "ExchgRateSF", sent(row, "ExchgRateSF"))
+                    Upsert("pvBoAAAPositionTrnGetTrnMstExt", 2, "qEventTrxID", dealID, "MasterBuyID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
+                           "qCPCode", CPCode, "TradeDate", DealDate, "ValueDate", ValueDate, "AccDate", AccDate, "PayDate", PayDate, "PurchaseDate", PurchaseDate, "MaturityDate", MaturityDate, "LCD", LCD, "NCD", NCD,
+                           "FixedRate", FixedRate, "FloatRate", FloatRate, "TranYTM", LCDFloatRate, "TranPrice", sent(row, "TranPrice"), "UnitFaceValue", row("UnitFaceValue"), "CummFV", row("UnitFaceValue"),
+                           "SCNetProceed", 0, "ExchgRateSF", sent(row, "ExchgRateSF"), "SettCurrency", SettCurr, "FloatIndex", FloatIndex, "DayCountBasis", ExcelBasis, "Frequency", Frequency, "ValCode", ValCode,
+                           "ReversalFlag", 0, "Remarks", Remarks)
+                Next
+                Return
+            End If
             If TrnCode <> "II" AndAlso TrnCode <> "IC" Then
                 SaveSent(DTIRS)
                 Return
             End If
-            Const holdings As String = "pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"
             For Each row As DataRow In DTIRS.Rows
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim masterID As String = Text(row("qMasterID"))

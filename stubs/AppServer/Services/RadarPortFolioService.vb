@@ -484,28 +484,22 @@ Namespace Services
         End Function
 
         Public Sub IRSDTwithLimit(ByRef dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean) Implements IRadarPortFolioService.IRSDTwithLimit
-            ' A table without columns gets the allocation grid's columns; then each fund row gets its
-            ' NAV (latest) and the room its limits leave for the stock (no rule: no limit).
+            ' The table gets each of the allocation grid's columns it lacks (a new grid's table has none, a deal
+            ' listed for Edit lacks the grid's own, such as Veto); then each fund row gets its NAV (latest) and
+            ' the room its limits leave for the stock (no rule: no limit).
             If dt Is Nothing Then dt = New DataTable("IRSTrn")
-            If dt.Columns.Count = 0 Then
-                For Each name As String In {"qFundCode", "qStockCode", "qTrnCode", "qMasterID", "ParcelID", "Remarks", "ValCode", "FloatIndex", "SecFloatIndex", "Veto", "VetoErr"}
-                    dt.Columns.Add(name, GetType(String)).DefaultValue = ""
-                Next
-                For Each name As String In {"UnitFaceValue", "CummFV", "TranPrice", "FixedRate", "FloatRate", "WSProfit", "WSPrice", "MarketValue", "ExchgRateSF", "FXExchgRate", "SCGrossProceed", "SCNetProceed", "SecondPrincipal", "SwapNetProceed", "VAT", "NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Frequency", "DayCountBasis"}
-                    dt.Columns.Add(name, GetType(Double)).DefaultValue = 0
-                Next
-                For Each name As String In {"PurchaseDate", "LCD", "NCD"}
-                    dt.Columns.Add(name, GetType(Date))
-                Next
-                For Each name As String In {"UpFlag", "LimitFlag"}
-                    dt.Columns.Add(name, GetType(Boolean))
-                Next
-            End If
-            For Each name As String In {"NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate"}
-                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(Double))
+            For Each name As String In {"qFundCode", "qStockCode", "qTrnCode", "qMasterID", "ParcelID", "Remarks", "ValCode", "FloatIndex", "SecFloatIndex", "Veto", "VetoErr"}
+                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(String)).DefaultValue = ""
             Next
-            If Not dt.Columns.Contains("LimitFlag") Then dt.Columns.Add("LimitFlag", GetType(Boolean))
-            If Not dt.Columns.Contains("qFundCode") Then Return
+            For Each name As String In {"UnitFaceValue", "CummFV", "TranPrice", "FixedRate", "FloatRate", "WSProfit", "WSPrice", "MarketValue", "ExchgRateSF", "FXExchgRate", "SCGrossProceed", "SCNetProceed", "SecondPrincipal", "SwapNetProceed", "VAT", "NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Frequency", "DayCountBasis"}
+                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(Double)).DefaultValue = 0
+            Next
+            For Each name As String In {"PurchaseDate", "LCD", "NCD"}
+                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(Date))
+            Next
+            For Each name As String In {"UpFlag", "LimitFlag"}
+                If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(Boolean))
+            Next
             FillLimitRoom(dt, StockCode)
         End Sub
 
@@ -554,10 +548,12 @@ Namespace Services
 
         Public Function ReverseIRSEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date, ByVal CheckState As String) As Boolean Implements IRadarPortFolioService.ReverseIRSEvent
             ' Each deal ticked is marked reversed on the accounting date, so it leaves the listing; with "reverse
-            ' all related" ticked (CheckState 1), so are the other deals of its holding (MasterBuyID).
+            ' all related" ticked (CheckState 1), so are the other deals of its holding (MasterBuyID). A reversed
+            ' opening (IO, or one among all related) takes its holding off the holding list with it.
             For Each row As DataRow In ToTable.Rows
                 SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "qEventTrxID", Text(row("qEventTrxID")), "ReversalFlag", 1, "RevDate", RevAccDate)
                 If CheckState = "1" Then SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "MasterBuyID", Text(row("MasterBuyID")), "ReversalFlag", 1, "RevDate", RevAccDate)
+                If (Same(row("qTrnCode"), "IO") OrElse CheckState = "1") AndAlso Text(row("MasterBuyID")) <> "" Then Delete("pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock", "qMasterID", Text(row("MasterBuyID")))
             Next
             Return True
         End Function
