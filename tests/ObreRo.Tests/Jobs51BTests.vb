@@ -58,11 +58,16 @@ Public Class Jobs51BTests
         Assert.Empty(listedAfter)
     End Sub
 
-    ' PORTFOLIO > Interest Rate Swap Deal Entry, Edit/Reverse, Reverse: the opening deal IRSTRNJ51 of
-    ' 11/09/2026, ticked and reversed, leaves the listing.
+    ' PORTFOLIO > Interest Rate Swap Deal Entry, Edit/Reverse, Reverse: an opening deal of 11/09/2026 (as
+    ' the sample IRSTRNJ51, a deal of the test's own: reversing IRSTRNJ51 takes the sample holding the
+    ' close test closes), ticked and reversed, leaves the listing.
     <Fact>
     Public Sub IrsDealReversedLeavesTheListing()
         SignIn()
+        Dim deal As String = "IRST51B" & DateTime.Now.Ticks
+        AppServer.Store.Insert("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", deal, "MasterBuyID", "IRSM51B" & DateTime.Now.Ticks, "qFundCode", "FUND01", "qStockCode", "IRS*MYR*B01*3M", "qTrnCode", "IO",
+                               "DerType", "1", "TradeDate", New Date(2026, 9, 11), "MaturityDate", New Date(2029, 9, 15), "LCD", New Date(2026, 9, 15), "NCD", New Date(2026, 12, 15), "FixedRate", 0.0375D,
+                               "FloatRate", 0.039D, "TranPrice", 0.0375D, "UnitFaceValue", 1000000D, "SCNetProceed", 0D, "SettCurrency", "MYR", "ReversalFlag", 0, "Remarks", "IRS opened with BRK01")
         Dim uc As New UCRPIRSDealEntry
         Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
         OpenTab(uc, "IRS Deal Entry", Sub()
@@ -71,7 +76,7 @@ Public Class Jobs51BTests
                                                                               f.dtpTradeDate.DateTime = New Date(2026, 9, 11)
                                                                               Press(f, "btnList")
                                                                               before = ListedIn(f.gcIRSTrn, "qEventTrxID")
-                                                                              f.gvIRSTrn.SetRowCellValue(before.IndexOf("IRSTRNJ51"), "Select", True)
+                                                                              f.gvIRSTrn.SetRowCellValue(before.IndexOf(deal), "Select", True)
                                                                               Press(f, "btnReverse")
                                                                               f.dtpTradeDate.DateTime = New Date(2026, 9, 11)
                                                                               Press(f, "btnList")
@@ -79,8 +84,8 @@ Public Class Jobs51BTests
                                                                           End Sub)
                                           Press(uc, "btnReverse")
                                       End Sub)
-        Assert.Contains("IRSTRNJ51", before)
-        Assert.DoesNotContain("IRSTRNJ51", after)
+        Assert.Contains(deal, before)
+        Assert.DoesNotContain(deal, after)
     End Sub
 
     ' PORTFOLIO > Currency Forward Deal Entry: a forward deal picked with Edit and reversed leaves the

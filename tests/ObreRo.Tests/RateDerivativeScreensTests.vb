@@ -4,10 +4,10 @@ Imports DevExpress.XtraGrid
 ' The rate derivative deal screens of FormOnePortFolioMain.4.vb (PORTFOLIO > Interest Rate Swap Deal
 ' Entry, Forward Rate Agreement), created as their ribbon handlers create them, against the
 ' application server stand-in: the allocation grid takes its columns and each fund's limits from
-' IRSDTwithLimit, and a deal allocated to two funds is saved.
+' IRSDTwithLimit, and a deal allocated to two funds is saved (listed among the swap deals).
 Public Class RateDerivativeScreensTests
 
-    Private Shared Function Allocate(ByVal grid As GridControl, ByVal ParamArray fundsAndUnits() As Object) As DataTable
+    Friend Shared Function Allocate(ByVal grid As GridControl, ByVal ParamArray fundsAndUnits() As Object) As DataTable
         Dim dt As DataTable = CType(grid.DataSource, DataTable)
         For i As Integer = 0 To fundsAndUnits.Length - 1 Step 2
             Dim row As DataRow = If(i \ 2 < dt.Rows.Count, dt.Rows(i \ 2), dt.Rows.Add())
@@ -35,7 +35,7 @@ Public Class RateDerivativeScreensTests
                                           Find(Of BaseEdit)(uc, "cmbCounterParty").EditValue = "BRK01"
                                           Find(Of BaseEdit)(uc, "cmbFloatIndex").EditValue = "KLIBOR3M"
                                           Assert.Equal("FRA*MYR*B01*3M", Find(Of TextEdit)(uc, "txtStockCode").Text)
-                                          Find(Of CalcEdit)(uc, "calcFixRate").Value = 3.5D
+                                          Find(Of CalcEdit)(uc, "calcFixRate").Value = 0.035D
                                           Find(Of CalcEdit)(uc, "calcTtlFaceValue").Value = CDec(units + 1000000)
                                           ' A fixed-rate opening receives the coupon: the total face value turns negative.
                                           Assert.Equal(CDec(-units - 1000000), Find(Of CalcEdit)(uc, "calcTtlFaceValue").Value)
@@ -46,7 +46,7 @@ Public Class RateDerivativeScreensTests
                                           Press(uc, "btnSave")
                                       End Sub)
         Assert.True(Messages.Count = 2, String.Join(" | ", Messages))
-        Dim saved = AppServer.Store.Table("FRATrn").Select("UnitFaceValue = " & -units & " AND qFundCode = 'FUND01'")
+        Dim saved = AppServer.Store.Table("pvBoAAAPositionTrnGetTrnMstExt").Select("UnitFaceValue = '" & -units & "' AND qFundCode = 'FUND01' AND qStockCode = 'FRA*MYR*B01*3M' AND qTrnCode = 'IO'")
         Assert.Single(saved)
     End Sub
 
@@ -68,7 +68,7 @@ Public Class RateDerivativeScreensTests
                                           Find(Of TextEdit)(uc, "txtFixTenor").Text = "5"
                                           Find(Of BaseEdit)(uc, "cmbCounterParty").EditValue = "BRK01"
                                           Assert.Equal("IRS*MYR*B01*5M", Find(Of TextEdit)(uc, "txtStockCode").Text)
-                                          Find(Of CalcEdit)(uc, "calcFixedRate").Value = 3.75D
+                                          Find(Of CalcEdit)(uc, "calcFixedRate").Value = 0.0375D
                                           Find(Of TextEdit)(uc, "txtValCode").Text = ""
                                           Allocate(grid, "FUND01", CDbl(units), "FUND02", 250000.0)
                                           Press(uc, "btnSave")
@@ -78,7 +78,7 @@ Public Class RateDerivativeScreensTests
                                       End Sub)
         Assert.True(shown.Count = 1 AndAlso shown(0) = MainMdl.MYLanguage.Str_MissingInformation, String.Join(" | ", Messages))
         Assert.True(Messages.Count = 2, String.Join(" | ", Messages))
-        Dim saved = AppServer.Store.Table("IRSTrn").Select("UnitFaceValue = " & units & " AND qFundCode = 'FUND01'")
+        Dim saved = AppServer.Store.Table("pvBoAAAPositionTrnGetTrnMstExt").Select("UnitFaceValue = '" & units & "' AND qFundCode = 'FUND01' AND qStockCode = 'IRS*MYR*B01*5M' AND qTrnCode = 'IO'")
         Assert.Single(saved)
     End Sub
 

@@ -1,0 +1,122 @@
+Imports ObreRo
+
+''' <summary>Rate derivative deals of issue 56 opened from their screens, then found again as holdings and deals.</summary>
+Public Class Jobs56ATests
+
+    ' The holding dialog lists the stock's holdings; the step records those of the units given and picks
+    ' the one (none when it is not listed).
+    Private Shared Function PickHolding(ByVal stockCode As String, ByVal units As Decimal, ByVal listed As List(Of DataRow)) As Action(Of FormIRSHolding)
+        Return Sub(f)
+                   f.cmbStockCode.EditValue = stockCode
+                   Press(f, "btnList")
+                   Dim rows As List(Of DataRow) = CType(f.gcIRSHolding.DataSource, DataTable).Rows.Cast(Of DataRow).ToList()
+                   Dim ours As List(Of DataRow) = rows.Where(Function(r) CDec(r("UnitFaceValue")) = units).ToList()
+                   ' copies: the screen clears the table it is given
+                   listed.Clear()
+                   listed.AddRange(ours.Select(Function(r) r.Table.Clone().LoadDataRow(r.ItemArray, True)))
+                   If ours.Count = 1 Then
+                       f.gcIRSHoldingView.SelectRow(rows.IndexOf(ours(0)))
+                       Press(f, "btnSelect")
+                   End If
+               End Sub
+    End Function
+
+    ' PORTFOLIO > Forward Rate Agreement, Open: FUND01 pays 3.5% fixed on KLB for 7 months from month 3
+    ' (a new code, FRA*MYR*B01*7M, created as it is saved); Fixing lists it from List Holding and fixes
+    ' KLB at 4%, Close closes it (it leaves the holdings), and Edit > List Transaction lists the
+    ' holding's opening, fixing and close.
+    <Fact>
+    Public Sub FraOpenedOnANewCodeIsHeldFixedClosedAndListed()
+        SignIn()
+        Dim uc As New UCRPFRADealEntry
+        Dim units As Decimal = New Random().Next(100, 900) * 1000
+        Dim atFixing As New List(Of DataRow), atClose As New List(Of DataRow), afterClose As New List(Of DataRow)
+        Dim master As String = Nothing, codes As List(Of String) = Nothing
+        OpenTab(uc, "FRA Deal Entry", Sub()
+                                          uc.txtMonth.Text = "7"
+                                          uc.cmbSettCurr.EditValue = "MYR"
+                                          uc.cmbCounterParty.EditValue = "BRK01"
+                                          uc.cmbFloatIndex.EditValue = "KLB"
+                                          uc.txtStartMonth.Text = "3"
+                                          uc.cmbExcelBasis.SelectedIndex = 3
+                                          uc.calcFixRate.Value = 0.035D
+                                          uc.calcTtlFaceValue.Value = units
+                                          RateDerivativeScreensTests.Allocate(uc.gcFRA, "FUND01", CDbl(-units))
+                                          Press(uc, "btnSave")
+                                          uc.CmbTranMode.SelectedIndex = 1
+                                          WhenShown(PickHolding("FRA*MYR*B01*7M", -units, atFixing))
+                                          Press(uc, "btnListHolding")
+                                          master = Convert.ToString(atFixing(0)("qMasterID"))
+                                          uc.calcFloatRate.Value = 0.04D
+                                          Press(uc, "btnSave")
+                                          uc.CmbTranMode.SelectedIndex = 2
+                                          WhenShown(PickHolding("FRA*MYR*B01*7M", -units, atClose))
+                                          Press(uc, "btnListHolding")
+                                          Press(uc, "btnSave")
+                                          uc.CmbTranMode.SelectedIndex = 2
+                                          WhenShown(PickHolding("FRA*MYR*B01*7M", -units, afterClose))
+                                          Press(uc, "btnListHolding")
+                                          uc.CmbTranMode.SelectedIndex = 3
+                                          WhenShown(Of FormIRSTrnListing)(Sub(f)
+                                                                              Press(f, "btnList")
+                                                                              Dim deals As DataTable = CType(f.gcIRSTrn.DataSource, DataTable)
+                                                                              codes = deals.Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("MasterBuyID")) = master).Select(Function(r) Convert.ToString(r("qTrnCode"))).ToList()
+                                                                          End Sub)
+                                          Press(uc, "btnListTrn")
+                                      End Sub)
+        Assert.True(Messages.Count = 3 AndAlso Messages.All(Function(m) m = MainMdl.MYLanguage.Str_RecordsSaved), String.Join(" | ", Messages))
+        Assert.Equal(0.035D, CDec(atFixing(0)("FixedRate")))
+        Assert.Equal(0.04D, CDec(atClose(0)("PurchaseYTM")))
+        Assert.Empty(afterClose)
+        Assert.Equal(New String() {"IO", "II", "IC"}, codes.ToArray())
+    End Sub
+
+    ' PORTFOLIO > Interest Rate Swap Deal Entry, Open: FUND01 pays 3.6% fixed against KLB (3.8% for the
+    ' first 6 months) on IRS*MYR*B01*6M, a new code; Fixing lists it from List Holding and fixes KLB at 4%
+    ' for the next period; Edit/Reverse lists its opening and fixing, and the opening reversed takes the
+    ' holding off the holding list.
+    <Fact>
+    Public Sub IrsOpenedIsHeldFixedAndItsOpeningReversedWithTheHolding()
+        SignIn()
+        Dim uc As New UCRPIRSDealEntry
+        Dim units As Decimal = New Random().Next(100, 900) * 1000
+        Dim atFixing As New List(Of DataRow), afterReversal As New List(Of DataRow)
+        Dim master As String = Nothing, codes As List(Of String) = Nothing
+        OpenTab(uc, "IRS Deal Entry", Sub()
+                                          uc.cmbSettCurr.EditValue = "MYR"
+                                          uc.cmbFloatIndex.EditValue = "KLB"
+                                          uc.cmbCounterParty.EditValue = "BRK01"
+                                          uc.txtFixTenor.Text = "6"
+                                          uc.dtpMaturityDate.DateTime = uc.dtpLCD.DateTime.AddYears(3)
+                                          uc.cmbExcelBasis.SelectedIndex = 3
+                                          uc.calcFixedRate.Value = 0.036D
+                                          uc.calcFloatRate.Value = 0.038D
+                                          RateDerivativeScreensTests.Allocate(uc.gcIRS, "FUND01", CDbl(-units))
+                                          Press(uc, "btnSave")
+                                          uc.cmbTranType.SelectedIndex = 1
+                                          WhenShown(PickHolding("IRS*MYR*B01*6M", -units, atFixing))
+                                          Press(uc, "btnListHolding")
+                                          master = Convert.ToString(atFixing(0)("qMasterID"))
+                                          uc.calcFloatRate.Value = 0.04D
+                                          Press(uc, "btnSave")
+                                          uc.cmbTranType.SelectedIndex = 3
+                                          WhenShown(Of FormIRSTrnListing)(Sub(f)
+                                                                              Press(f, "btnList")
+                                                                              Dim deals As DataTable = CType(f.gcIRSTrn.DataSource, DataTable)
+                                                                              Dim ours As List(Of DataRow) = deals.Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("MasterBuyID")) = master).ToList()
+                                                                              codes = ours.Select(Function(r) Convert.ToString(r("qTrnCode"))).ToList()
+                                                                              f.gvIRSTrn.SetRowCellValue(deals.Rows.IndexOf(ours.First(Function(r) Convert.ToString(r("qTrnCode")) = "IO")), "Select", True)
+                                                                              Press(f, "btnReverse")
+                                                                          End Sub)
+                                          Press(uc, "btnReverse")
+                                          uc.cmbTranType.SelectedIndex = 1
+                                          WhenShown(PickHolding("IRS*MYR*B01*6M", -units, afterReversal))
+                                          Press(uc, "btnListHolding")
+                                      End Sub)
+        Assert.Equal(0.038D, CDec(atFixing(0)("PurchaseYTM")))
+        Assert.Equal(New String() {"IO", "II"}, codes.ToArray())
+        Assert.Contains(String.Format(MainMdl.MYLanguage.Str_IRSReverseMsg, "IRS"), Messages)
+        Assert.Empty(afterReversal)
+    End Sub
+
+End Class
