@@ -126,13 +126,14 @@ Public Class ServerOperationsATests
 
     ' PORTFOLIO > Cash Deal Entry Screen, banker's acceptance (BA): the placement saved with its BA number and
     ' amount paid reaches the server as a cash event of its own (HP) carrying them; Sell BA lists it among the
-    ' fund's acceptances bought that day and, sold, books the sale and leaves the list.
+    ' fund's acceptances bought that day and, sold, books the sale and leaves the list; Edit then lists the
+    ' purchase among the deals of the day, and not its sale.
     <Fact>
     Public Sub CashBetweenAccountsPlacementIsBookedWithItsBaNumber()
         SignIn()
         Dim uc As New UCRCBoCashDealEntry
         Dim baNumber As String = UniqueCode("BA"), remark As String = UniqueCode("BA placement ")
-        Dim listed As List(Of String) = Nothing, figures As String() = Nothing, afterSale As List(Of String) = Nothing
+        Dim listed As List(Of String) = Nothing, figures As String() = Nothing, afterSale As List(Of String) = Nothing, deals As List(Of String) = Nothing
         OpenTab(uc, "Placement Entry",
                 Sub()
                     Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
@@ -169,6 +170,15 @@ Public Class ServerOperationsATests
                                                           f.Close()
                                                       End Sub)
                     Press(uc, "btnSellBA")
+
+                    WhenShown(Of FormRPCashTranListing)(Sub(f)
+                                                            Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND01")
+                                                            Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtTradeDate").DateTime = bizDate
+                                                            Press(f, "btnList")
+                                                            deals = ListedIn(Find(Of GridControl)(f, "gcCshTrn"), "qEventTrxID")
+                                                            f.Close()
+                                                        End Sub)
+                    Press(uc, "btnEdit")
                 End Sub)
         Dim saved As DataRow() = AppServer.Store.Table("BoCshEventTrn").Select("Remarks = '" & remark & "'")
         Assert.Equal(1, saved.Length)
@@ -183,6 +193,8 @@ Public Class ServerOperationsATests
         Dim sale As DataRow = AppServer.Store.Table("BoCshEventTrn").Select("qTrnCode = 'HS' AND ParcelID = '" & baNumber & "'").Single()
         Assert.Equal({Convert.ToString(saved(0)("qEventTrxID")), "CUST01"}, {Convert.ToString(sale("MasterBuyID")), Convert.ToString(sale("qCPCode"))})
         Assert.Equal({499178.08, 500.0, 178.08}, {CDbl(sale("SCNetProceed")), CDbl(sale("TranIncome")), CDbl(sale("TranGains"))})
+        Assert.Contains(Convert.ToString(saved(0)("qEventTrxID")), deals)
+        Assert.DoesNotContain(Convert.ToString(sale("qEventTrxID")), deals)
     End Sub
 
 End Class

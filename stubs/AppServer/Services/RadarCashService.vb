@@ -144,9 +144,10 @@ Namespace Services
         End Function
 
         Public Function GetCashTrnListingByFundAndDate(ByVal szFundCode As String, ByVal Trad As Date) As DataTable Implements IRadarCashService.GetCashTrnListingByFundAndDate
-            ' The cash deals entered (the cash events Cash Deal Entry's saves keep) of the fund (a
-            ' pattern, "%%" for every fund) traded on the date asked, with the columns the listing and
-            ' its edit read, typed (no custodian fee is kept with a deal: 0).
+            ' The cash deals entered (the cash events Cash Deal Entry's saves keep) of the fund ("%%"
+            ' for every fund) traded on the date asked, with the columns the listing and its edit read,
+            ' typed (no custodian fee is kept with a deal: 0). A banker's acceptance's sale (HS, which
+            ' Sell BA books) is no deal of its own: it is left out.
             Dim result As New DataTable("BoCshEventTrn")
             For Each name As String In {"qEventTrxID", "qTrnCode", "qFundCode", "qStockCode", "qCPCode", "SettCurrency", "qBankAccNo", "CustodianCode", "Remarks", "ParcelID"}
                 result.Columns.Add(name, GetType(String))
@@ -157,7 +158,7 @@ Namespace Services
             result.Columns.Add("TranYTM", GetType(Double))
             result.Columns.Add("CshTrnAccruedValuation", GetType(Integer))
             result.Columns.Add("CustodianFeeFC", GetType(Double)).DefaultValue = 0.0
-            Return FilteredBetween(result, "TradeDate", Trad, Trad, "qFundCode", szFundCode)
+            Return RowsWhere(result, Function(r) Matches(r, {"qFundCode", AllOr(szFundCode)}) AndAlso InRange(r, "TradeDate", Trad, Trad) AndAlso Not Matches(r, {"qTrnCode", "HS"}))
         End Function
 
         Public Function GetCashTrnListingByFundGrpTradeDate(ByVal StrFundGrp As String, ByVal Trade As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarCashService.GetCashTrnListingByFundGrpTradeDate
