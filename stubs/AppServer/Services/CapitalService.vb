@@ -55,7 +55,8 @@ Namespace Services
         End Function
 
         Public Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal arg1 As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDStatusCurrency
-            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum), "SettCurr", KeyOrAll(SettCurr), "PayCurr", KeyOrAll(PayCurr))
+            ' The batch's withdrawals at the status asked (the final process form asks for A, waiting final upload) in the currencies chosen.
+            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum), "Status", KeyOrAll(arg1), "SettCurr", KeyOrAll(SettCurr), "PayCurr", KeyOrAll(PayCurr))
         End Function
 
         Public Function GetCYDATRAWithdrawalByBatchIDToProcess(ByVal qBatchID As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDToProcess
@@ -89,7 +90,16 @@ Namespace Services
         End Function
 
         Public Sub UploadCYDATRAWithdrawalFinal(ByVal Capital As DataTable, ByVal ceBankRate As String, ByVal ceCounterRate As String, ByVal ceClientRate As String, ByVal FundCode As String, ByVal CounterParty As String) Implements ICapitalService.UploadCYDATRAWithdrawalFinal
-            Save(Capital)
+            ' Each withdrawal of the batch sent is completed (T, as the print tab lists batches) with the payment figures
+            ' the form worked out: the net amount in the settlement currency, the bank charges, the amount and charges in
+            ' the payment currency, the payment mode and cheque. The back office postings of the payments (at the rates
+            ' given, with the FX gain to the fund named) follow the real server's own rules: none are booked here.
+            For Each row As DataRow In Capital.Rows
+                If row.RowState = DataRowState.Deleted OrElse Store.Find("qTempTrnID", "TmpCYDATRAWithdrawalProcess", "qTempTrnID", Text(row("qTempTrnID"))) Is Nothing Then Continue For
+                Upsert("TmpCYDATRAWithdrawalProcess", 1, "qTempTrnID", Text(row("qTempTrnID")), "Status", "T", "NetProceed", row("Amount"), "ExpBankCharges", row("ExpBankCharges"),
+                       "NetAmountMYR", row("NetAmountMYR"), "ExpBankChargesMYR", row("ExpBankChargesMYR"), "HandlingChargesMYR", row("HandlingChargesMYR"), "SSTAmountMYR", row("SSTAmountMYR"),
+                       "PaymentMode", row("PaymentMode"), "ChequeNo", row("ChequeNo"), "ChequeDate", row("ChequeDate"))
+            Next
         End Sub
 
         Public Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) Implements ICapitalService.WithdrawalApproveReject
