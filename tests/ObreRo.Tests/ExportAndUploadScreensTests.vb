@@ -203,13 +203,14 @@ Public Class ExportAndUploadScreensTests
 
     ' LOAN > Analysis > Projected Schedule, Project: the chart shows a bar a year for the account's
     ' year-end balance, principal paid and interest paid, each the sum of that year's payments; with no
-    ' account chosen the user is asked for one. The loan LOANAP97 shows its payment frequency (M) and
-    ' payment structure (1) as Loan Approval's lists name them.
+    ' account chosen the user is asked for one. The loan LOANAP97 shows its payment frequency (SA) and
+    ' payment structure (1) as Loan Approval's lists name them, and its schedule's payments are
+    ' half-yearly, as its terms.
     <Fact>
     Public Sub ProjectedScheduleChartsEachYearsSumsOfTheAccountsPayments()
         SignIn()
         Dim uc As New UcRLProjectedSchedule
-        Dim bars As String() = Nothing, terms As String() = Nothing
+        Dim bars As String() = Nothing, terms As String() = Nothing, payments As List(Of String) = Nothing
         Tab(uc, "Projected Schedule",
             Sub()
                 Press(uc, "btnProject")
@@ -221,9 +222,11 @@ Public Class ExportAndUploadScreensTests
                 Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode").SetMyValue("LOANAP97")
                 Press(uc, "btnProject")
                 terms = {"lblPymtFreqInfo", "lblIntCmpdFreqInfo", "lblPymtStructureInfo"}.Select(Function(n) Find(Of Control)(uc, n).Text).ToArray()
+                payments = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcProjSchedule"), "NPD").Select(Function(d) CDate(d).ToString("yyyy-MM-dd")).ToList()
             End Sub)
         Assert.Equal({"0:2027=700", "0:2028=0", "1:2027=300", "1:2028=700", "2:2027=27", "2:2028=10.5"}, bars)
-        Assert.Equal({"Monthly", "Monthly", "Fixed Principal"}, terms)
+        Assert.Equal({"Semi Annually", "Semi Annually", "Fixed Principal"}, terms)
+        Assert.Equal({"2027-06-01", "2027-12-01", "2028-06-01", "2028-12-01"}, payments)
     End Sub
 
     ' ---- helpers ----

@@ -661,15 +661,16 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal("Update Bond LCD NCD Done.", Messages.Last())
     End Sub
     ' Loan > Transaction: a fund picked before the loan account is refused and cleared; a drawdown on
-    ' an account takes the account's currency, rate and interest type (2, Floating), pays out the
-    ' principal and interest less the expenses, and Save records it as a loan event of the account.
+    ' an account takes the account's currency, rate (its stored fractions: 5.25% plus 2.00%) and
+    ' interest type (2, Floating), pays out the principal and interest less the expenses, and Save
+    ' records it as a loan event of the account.
     <Fact>
     Public Sub LoanDrawdownIsSaved()
         SignIn()
         Dim remark As String = "Drawdown " & DateTime.Now.ToString("HHmmssfff")
         Dim uc As New UcRLLoanTransaction
         Dim fundAfterRefusal As String = Nothing
-        Dim currency As String = Nothing, intType As String = Nothing
+        Dim currency As String = Nothing, intType As String = Nothing, spread As String = Nothing
         Dim rate As Decimal
         Dim netProceed As Decimal
         OpenTab(uc, "Loan Transaction", Sub()
@@ -679,6 +680,7 @@ Public Class ScreensOfPiece6Tests
                                             currency = uc.txtCurrCode.Text
                                             intType = uc.lblIntTypeDesc.Text
                                             rate = uc.calcIntRate.Value
+                                            spread = uc.lblIntPlusDesc.Text
                                             uc.cmbFundCode.SetMyValue("FUND01")
                                             uc.dtpTradeDate.EditValue = New Date(2026, 11, 2)
                                             uc.calcPrincipalAmt.Value = 1000000D
@@ -692,7 +694,8 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal("", fundAfterRefusal)
         Assert.Equal("USD", currency)
         Assert.Equal("Floating", intType)
-        Assert.Equal(4D, rate)
+        Assert.Equal(0.0725D, rate)
+        Assert.Equal("2.00%", spread)
         Assert.Equal(-1004800D, netProceed)
         Dim saved As DataRow = Assert.Single(AppServer.Store.Table("BoAAAPositionTrn").Select("Remarks = '" & remark & "'"))
         Assert.Equal("LD", CStr(saved("qTrnCode")))
