@@ -61,6 +61,8 @@ Public Class JoinedForwardScreensTests
                                                          Assert.Equal(1, myUc.rgOpenClose.SelectedIndex)
                                                          Assert.Equal(30000D, CDec(myUc.CalcFaceValue.EditValue))
                                                          Assert.Equal("HTKJ1", myUc.txtHedgeTagKey.Text)
+                                                         ' the pair of the forward's derivative security row, hedged in USD
+                                                         Assert.Equal({"USD/MYR", "USD", "MYR"}, {myUc.cmbCurrPair.Text, myUc.cmbHedgeCurr.Text, myUc.cmbSettledCurr.Text})
                                                      End Sub)
         Assert.Empty(Messages)
     End Sub

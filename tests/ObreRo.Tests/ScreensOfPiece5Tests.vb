@@ -264,7 +264,8 @@ Public Class ScreensOfPiece5Tests
     End Sub
     ' REPORT > User Report: the user-defined reports are listed under their report type, each type once,
     ' reports by name within it. Daily Cash Balance, double-clicked, asks for its fund and date and
-    ' previews the fund's cash flows settled by that date (the SQL the server answers); Holdings by
+    ' previews the fund's cash flows settled by that date (the SQL the server answers), in amounts of the
+    ' fund's cash; Holdings by
     ' Sector previews each holding with its stock's market sector.
     <Fact>
     Public Sub UserReportListsTheUserDefinedReportsByTypeAndPreviewsDailyCashBalance()
@@ -289,11 +290,11 @@ Public Class ScreensOfPiece5Tests
                                       watch.Start()
                                       DoubleClickNode(treeSdf, node)
                                   End Sub
-                    For Each asAt As Date In {#11/27/2026#, #12/15/2026#}
+                    For Each fundAsAt As Tuple(Of String, Date) In {Tuple.Create("FUND04", #11/27/2026#), Tuple.Create("FUND04", #12/15/2026#), Tuple.Create("FUND01", #1/2/2026#)}
                         WhenShown(Of FormRRAutoParam)(Sub(f)
                                                           dialogTitle = f.Text
-                                                          PickFromList(f, "FundCode", "FUND04", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
-                                                          Find(Of DevExpress.XtraEditors.DateEdit)(f, "AsAt").DateTime = asAt
+                                                          PickFromList(f, "FundCode", fundAsAt.Item1, DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                          Find(Of DevExpress.XtraEditors.DateEdit)(f, "AsAt").DateTime = fundAsAt.Item2
                                                           Press(f, "btnOK")
                                                       End Sub)
                         preview(treeSdf.Nodes(0).Nodes(0))
@@ -306,10 +307,12 @@ Public Class ScreensOfPiece5Tests
         ' 25/11/2026, and its fee of 500 paid on 30/11/2026 once that date is reached
         Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC", "FUND04|MYR|3000"}, previews(0).ToArray())
         Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC", "FUND04|MYR|3000", "FUND04|MYR|-500"}, previews(1).ToArray())
+        ' FUND01's placement of its idle cash of MYR 10,000 (CSHTRN01) on 02/01/2026
+        Assert.Equal({"UDR_CASH_DAILY||", "qFundCode|StockCurrency|AmountSC", "FUND01|MYR|10000"}, previews(2).ToArray())
         ' each holding's stock named with its sector: Maybank a financial, Tenaga a utility
-        Assert.Equal("SectorName|qStockCode|UnitFaceValue", previews(2)(1))
-        Assert.Contains(previews(2), Function(r) r.StartsWith("Financial services|1155|"))
-        Assert.Contains(previews(2), Function(r) r.StartsWith("Utilities|5347|"))
+        Assert.Equal("SectorName|qStockCode|UnitFaceValue", previews(3)(1))
+        Assert.Contains(previews(3), Function(r) r.StartsWith("Financial services|1155|"))
+        Assert.Contains(previews(3), Function(r) r.StartsWith("Utilities|5347|"))
     End Sub
 
     ' COMPLIANCE > Breach Approval: Browse lists the breaches of the chosen product type on the chosen
@@ -399,12 +402,15 @@ Public Class ScreensOfPiece5Tests
                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpEndDate").DateTime = New Date(2026, 12, 15)
                     Press(UC, "btnView")
                     Dim ids As List(Of String) = ShownIn(view, "TranID")
-                    Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
-                    Assert.Equal(1200.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0002"), "CalBal")))
+                    ' the account's movements of the range, each a transaction of its own (no opening balance among them)
+                    Assert.Equal({"Dividend received", "Coupon received", "Placement paid"}, ShownIn(view, "TranDesc").ToArray())
+                    Assert.Equal(1000.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0001"), "CalBal")))
+                    Assert.Equal(1500.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0002"), "CalBal")))
+                    Assert.Equal(1200.0, CDbl(view.GetRowCellValue(ids.IndexOf("BB5-0003"), "CalBal")))
                     ' from Saturday 12 December: the balance on the weekday before (Friday 11: 1,000 + 500) opens it
                     Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpStartDate").DateTime = New Date(2026, 12, 12)
                     Press(UC, "btnView")
-                    Assert.Equal({"", "BB5-0002"}, ShownIn(view, "TranID").ToArray())
+                    Assert.Equal({"", "BB5-0003"}, ShownIn(view, "TranID").ToArray())
                     Assert.Equal({1500.0, 1200.0}, {CDbl(view.GetRowCellValue(0, "CalBal")), CDbl(view.GetRowCellValue(1, "CalBal"))})
 
                     ' the trust account of ledger 110209 (BANKAC09, unless the bank account test has renumbered it)
