@@ -6,7 +6,7 @@ Namespace RS_RadarBond
             Inherits FendarenDataTable(Of sp_GetBndMstFundViewRow)
 
             Public Sub New()
-                MyBase.New("sp_GetBndMstFundView", "AccruedInterest", GetType(Decimal), "AmortAccreation", GetType(Int32), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Decimal), "CostFC", GetType(Int32), "CostSC", GetType(Decimal), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "PVBP", GetType(String), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "Tenor", GetType(Decimal), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "ValueYTM", GetType(Decimal), "AssetClass", GetType(String), "FreezeUnit", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "RefPrice", GetType(Decimal), "Weight", GetType(Decimal), "qDerType", GetType(String), "qProductType", GetType(String))
+                MyBase.New("sp_GetBndMstFundView", "AccruedInterest", GetType(Decimal), "AmortAccreation", GetType(Int32), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Decimal), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Double), "PVBP", GetType(Double), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "Tenor", GetType(Decimal), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "ValueYTM", GetType(Double), "AssetClass", GetType(String), "FreezeUnit", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "RefPrice", GetType(Decimal), "Weight", GetType(Decimal), "qDerType", GetType(String), "qProductType", GetType(String))
             End Sub
 
             Public Function Newsp_GetBndMstFundViewRow() As sp_GetBndMstFundViewRow
@@ -57,11 +57,11 @@ Namespace RS_RadarBond
                 End Set
             End Property
 
-            Public Property CostFC As Integer
+            Public Property CostFC As Decimal
                 Get
-                    Return GetValue(Of Integer)("CostFC")
+                    Return GetValue(Of Decimal)("CostFC")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("CostFC") = value
                 End Set
             End Property
@@ -111,20 +111,20 @@ Namespace RS_RadarBond
                 End Set
             End Property
 
-            Public Property PurchaseYTM As Decimal
+            Public Property PurchaseYTM As Double
                 Get
-                    Return GetValue(Of Decimal)("PurchaseYTM")
+                    Return GetValue(Of Double)("PurchaseYTM")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As Double)
                     Me("PurchaseYTM") = value
                 End Set
             End Property
 
-            Public Property PVBP As String
+            Public Property PVBP As Double
                 Get
-                    Return GetValue(Of String)("PVBP")
+                    Return GetValue(Of Double)("PVBP")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Double)
                     Me("PVBP") = value
                 End Set
             End Property
@@ -237,11 +237,11 @@ Namespace RS_RadarBond
                 End Set
             End Property
 
-            Public Property ValueYTM As Decimal
+            Public Property ValueYTM As Double
                 Get
-                    Return GetValue(Of Decimal)("ValueYTM")
+                    Return GetValue(Of Double)("ValueYTM")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As Double)
                     Me("ValueYTM") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_RadarBond
             Inherits FendarenDataTable(Of FoBndFundViewRow)
 
             Public Sub New()
-                MyBase.New("FoBndFundView", "AccInt", GetType(String), "BndBuyTrnID", GetType(String), "Cost", GetType(Decimal), "ExchgRateSF", GetType(String), "FaceValue", GetType(Decimal), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PVBP", GetType(String), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "Tenor", GetType(Decimal), "Yield", GetType(Decimal))
+                MyBase.New("FoBndFundView", "AccInt", GetType(Double), "BndBuyTrnID", GetType(String), "Cost", GetType(Decimal), "ExchgRateSF", GetType(Double), "FaceValue", GetType(Decimal), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PVBP", GetType(Double), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "Tenor", GetType(Decimal), "Yield", GetType(Decimal))
             End Sub
 
             Public Function NewFoBndFundViewRow() As FoBndFundViewRow
@@ -21,11 +21,11 @@ Namespace RS_RadarBond
                 MyBase.New(builder)
             End Sub
 
-            Public Property AccInt As String
+            Public Property AccInt As Double
                 Get
-                    Return GetValue(Of String)("AccInt")
+                    Return GetValue(Of Double)("AccInt")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Double)
                     Me("AccInt") = value
                 End Set
             End Property
@@ -48,11 +48,11 @@ Namespace RS_RadarBond
                 End Set
             End Property
 
-            Public Property ExchgRateSF As String
+            Public Property ExchgRateSF As Double
                 Get
-                    Return GetValue(Of String)("ExchgRateSF")
+                    Return GetValue(Of Double)("ExchgRateSF")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Double)
                     Me("ExchgRateSF") = value
                 End Set
             End Property
@@ -84,11 +84,11 @@ Namespace RS_RadarBond
                 End Set
             End Property
 
-            Public Property PVBP As String
+            Public Property PVBP As Double
                 Get
-                    Return GetValue(Of String)("PVBP")
+                    Return GetValue(Of Double)("PVBP")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Double)
                     Me("PVBP") = value
                 End Set
             End Property

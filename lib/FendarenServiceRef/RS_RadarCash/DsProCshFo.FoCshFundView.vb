@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of FoCshFundViewRow)
 
             Public Sub New()
-                MyBase.New("FoCshFundView", "Cost", GetType(Decimal), "ExchgRateSF", GetType(String), "FaceValue", GetType(Decimal), "MaturityDate", GetType(DateTime), "qAssetClass", GetType(String), "qCshTrnID", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qStockCode", GetType(String), "Rate", GetType(Decimal), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TradeDate", GetType(DateTime))
+                MyBase.New("FoCshFundView", "Cost", GetType(Decimal), "ExchgRateSF", GetType(Double), "FaceValue", GetType(Decimal), "MaturityDate", GetType(DateTime), "qAssetClass", GetType(String), "qCshTrnID", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qStockCode", GetType(String), "Rate", GetType(Decimal), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TradeDate", GetType(DateTime))
             End Sub
 
             Public Function NewFoCshFundViewRow() As FoCshFundViewRow
@@ -30,11 +30,11 @@ Namespace RS_RadarCash
                 End Set
             End Property
 
-            Public Property ExchgRateSF As String
+            Public Property ExchgRateSF As Double
                 Get
-                    Return GetValue(Of String)("ExchgRateSF")
+                    Return GetValue(Of Double)("ExchgRateSF")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Double)
                     Me("ExchgRateSF") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of GetCshMstFundViewRow)
 
             Public Sub New()
-                MyBase.New("GetCshMstFundView", "AccruedInterest", GetType(Decimal), "CostFC", GetType(Int32), "CostSC", GetType(Decimal), "FreezeUnit", GetType(Int32), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "AssetClass", GetType(String), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "RefPrice", GetType(Decimal), "ValueYTM", GetType(Decimal), "Weight", GetType(Decimal), "qDerType", GetType(String), "qProductType", GetType(String))
+                MyBase.New("GetCshMstFundView", "AccruedInterest", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Decimal), "FreezeUnit", GetType(Int32), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Double), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qMasterID", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "AssetClass", GetType(String), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "RefPrice", GetType(Decimal), "ValueYTM", GetType(Decimal), "Weight", GetType(Decimal), "qDerType", GetType(String), "qProductType", GetType(String))
             End Sub
 
             Public Function NewGetCshMstFundViewRow() As GetCshMstFundViewRow
@@ -30,11 +30,11 @@ Namespace RS_RadarCash
                 End Set
             End Property
 
-            Public Property CostFC As Integer
+            Public Property CostFC As Decimal
                 Get
-                    Return GetValue(Of Integer)("CostFC")
+                    Return GetValue(Of Decimal)("CostFC")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("CostFC") = value
                 End Set
             End Property
@@ -93,11 +93,11 @@ Namespace RS_RadarCash
                 End Set
             End Property
 
-            Public Property PurchaseYTM As Decimal
+            Public Property PurchaseYTM As Double
                 Get
-                    Return GetValue(Of Decimal)("PurchaseYTM")
+                    Return GetValue(Of Double)("PurchaseYTM")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As Double)
                     Me("PurchaseYTM") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of FoDevMstFundViewRow)
 
             Public Sub New()
-                MyBase.New("FoDevMstFundView", "ExchgRateSF", GetType(Double), "FaceValue", GetType(Double), "MaturityDate", GetType(DateTime), "qAssetClass", GetType(String), "qDerType", GetType(String), "qKLSESector", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "RefPriceRetail", GetType(String), "SectorName", GetType(String), "SettleAmount", GetType(Double), "StockCurrency", GetType(String), "StockName", GetType(String), "TradeDate", GetType(DateTime))
+                MyBase.New("FoDevMstFundView", "ExchgRateSF", GetType(Double), "FaceValue", GetType(Double), "MaturityDate", GetType(DateTime), "qAssetClass", GetType(String), "qDerType", GetType(String), "qKLSESector", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "RefPriceRetail", GetType(Double), "SectorName", GetType(String), "SettleAmount", GetType(Double), "StockCurrency", GetType(String), "StockName", GetType(String), "TradeDate", GetType(DateTime))
             End Sub
 
             Public Function NewFoDevMstFundViewRow() As FoDevMstFundViewRow
@@ -93,11 +93,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property RefPriceRetail As String
+            Public Property RefPriceRetail As Double
                 Get
-                    Return GetValue(Of String)("RefPriceRetail")
+                    Return GetValue(Of Double)("RefPriceRetail")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Double)
                     Me("RefPriceRetail") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of sp_GetDevMstFundViewRow)
 
             Public Sub New()
-                MyBase.New("sp_GetDevMstFundView", "AccruedInterest", GetType(Decimal), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Int32), "CostFC", GetType(Int32), "CostSC", GetType(Int32), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "qAssetClass", GetType(String), "qDerType", GetType(String), "qKLSESector", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "RefPrice", GetType(Decimal), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "ValueYTM", GetType(Decimal), "AssetClass", GetType(String), "FreezeUnit", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "Weight", GetType(Decimal), "qIntSector", GetType(String), "qMasterID", GetType(String))
+                MyBase.New("sp_GetDevMstFundView", "AccruedInterest", GetType(Decimal), "AvgCost", GetType(Decimal), "AvgCostSC", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Decimal), "MarketValueFC", GetType(Double), "MaturityDate", GetType(DateTime), "Price", GetType(Decimal), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Double), "qAssetClass", GetType(String), "qDerType", GetType(String), "qKLSESector", GetType(String), "qProductType", GetType(String), "qStockCode", GetType(String), "RefPrice", GetType(Decimal), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "ValueYTM", GetType(Double), "AssetClass", GetType(String), "FreezeUnit", GetType(Decimal), "FundP", GetType(String), "Holding", GetType(Decimal), "Weight", GetType(Decimal), "qIntSector", GetType(String), "qMasterID", GetType(String))
             End Sub
 
             Public Function Newsp_GetDevMstFundViewRow() As sp_GetDevMstFundViewRow
@@ -39,29 +39,29 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property AvgCostSC As Integer
+            Public Property AvgCostSC As Decimal
                 Get
-                    Return GetValue(Of Integer)("AvgCostSC")
+                    Return GetValue(Of Decimal)("AvgCostSC")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("AvgCostSC") = value
                 End Set
             End Property
 
-            Public Property CostFC As Integer
+            Public Property CostFC As Decimal
                 Get
-                    Return GetValue(Of Integer)("CostFC")
+                    Return GetValue(Of Decimal)("CostFC")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("CostFC") = value
                 End Set
             End Property
 
-            Public Property CostSC As Integer
+            Public Property CostSC As Decimal
                 Get
-                    Return GetValue(Of Integer)("CostSC")
+                    Return GetValue(Of Decimal)("CostSC")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("CostSC") = value
                 End Set
             End Property
@@ -102,11 +102,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property PurchaseYTM As Decimal
+            Public Property PurchaseYTM As Double
                 Get
-                    Return GetValue(Of Decimal)("PurchaseYTM")
+                    Return GetValue(Of Double)("PurchaseYTM")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As Double)
                     Me("PurchaseYTM") = value
                 End Set
             End Property
@@ -219,11 +219,11 @@ Namespace RS_RadarDerivative
                 End Set
             End Property
 
-            Public Property ValueYTM As Decimal
+            Public Property ValueYTM As Double
                 Get
-                    Return GetValue(Of Decimal)("ValueYTM")
+                    Return GetValue(Of Double)("ValueYTM")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As Double)
                     Me("ValueYTM") = value
                 End Set
             End Property

@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of pBoAAAPositionMstHstSelectByFundViewRow)
 
             Public Sub New()
-                MyBase.New("pBoAAAPositionMstHstSelectByFundView", "AccruedInterest", GetType(Decimal), "AvgCost", GetType(Double), "AvgCostSC", GetType(Double), "CostFC", GetType(Decimal), "CostSC", GetType(String), "FreezeUnit", GetType(Decimal), "MarketValueFC", GetType(Double), "Price", GetType(Decimal), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "Weight", GetType(Double), "AssetClass", GetType(String), "FundP", GetType(String), "Holding", GetType(Decimal), "MaturityDate", GetType(DateTime), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "RefPrice", GetType(Decimal), "ValueYTM", GetType(Decimal), "qDerType", GetType(String), "qMasterID", GetType(String), "qProductType", GetType(String))
+                MyBase.New("pBoAAAPositionMstHstSelectByFundView", "AccruedInterest", GetType(Decimal), "AvgCost", GetType(Double), "AvgCostSC", GetType(Double), "CostFC", GetType(Decimal), "CostSC", GetType(Decimal), "FreezeUnit", GetType(Decimal), "MarketValueFC", GetType(Double), "Price", GetType(Decimal), "qAssetClass", GetType(String), "qIntSector", GetType(String), "qKLSESector", GetType(String), "qStockCode", GetType(String), "SectorName", GetType(String), "StockCurrency", GetType(String), "StockName", GetType(String), "TTrade", GetType(Int32), "UnGnL", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "Weight", GetType(Double), "AssetClass", GetType(String), "FundP", GetType(String), "Holding", GetType(Decimal), "MaturityDate", GetType(DateTime), "PurchaseDate", GetType(DateTime), "PurchaseYTM", GetType(Decimal), "RefPrice", GetType(Decimal), "ValueYTM", GetType(Decimal), "qDerType", GetType(String), "qMasterID", GetType(String), "qProductType", GetType(String))
             End Sub
 
             Public Function NewpBoAAAPositionMstHstSelectByFundViewRow() As pBoAAAPositionMstHstSelectByFundViewRow
@@ -57,11 +57,11 @@ Namespace RS_RadarStock
                 End Set
             End Property
 
-            Public Property CostSC As String
+            Public Property CostSC As Decimal
                 Get
-                    Return GetValue(Of String)("CostSC")
+                    Return GetValue(Of Decimal)("CostSC")
                 End Get
-                Set(ByVal value As String)
+                Set(ByVal value As Decimal)
                     Me("CostSC") = value
                 End Set
             End Property
