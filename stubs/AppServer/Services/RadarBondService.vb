@@ -103,10 +103,6 @@ Namespace Services
             Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qStockCode", StockCode)
         End Function
 
-        Public Function GetBondMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date, ByVal ProductType As String) As DsProBndBo.sp_GetBndMstFundViewDataTable Implements IRadarBondService.GetBondMstFundView
-            Return Filtered(New DsProBndBo.sp_GetBndMstFundViewDataTable, "qFundGrpCode", FundGrpCode, "qProductType", ProductType)
-        End Function
-
         Public Function GetBondMstStockView(ByVal StockCode As String, ByVal GetBoBizDate As Date, ByVal ProductType As String) As DsProBndBo.sp_GetBndMstStockViewDataTable Implements IRadarBondService.GetBondMstStockView
             Return Filtered(New DsProBndBo.sp_GetBndMstStockViewDataTable, "qStockCode", StockCode)
         End Function
@@ -156,8 +152,9 @@ Namespace Services
         End Function
 
         ''' <summary>Counting back from maturity: the coupons left, the days from the previous coupon to
-        ''' settlement, the days of that coupon period and the days from settlement to the next coupon.</summary>
-        Private Shared Sub CouponPeriod(ByVal settle As Date, ByVal maturity As Date, ByVal frequency As Integer, ByVal basis As Integer, ByRef coupons As Integer, ByRef run As Double, ByRef period As Double, ByRef toNext As Double)
+        ''' settlement, the days of that coupon period and the days from settlement to the next coupon (and
+        ''' the previous and next coupon dates).</summary>
+        Private Shared Sub CouponPeriod(ByVal settle As Date, ByVal maturity As Date, ByVal frequency As Integer, ByVal basis As Integer, ByRef coupons As Integer, ByRef run As Double, ByRef period As Double, ByRef toNext As Double, Optional ByRef lastCouponDate As Date = Nothing, Optional ByRef nextCouponDate As Date = Nothing)
             Dim nextCoupon As Date = maturity, lastCoupon As Date = maturity
             coupons = 0
             Do
@@ -170,6 +167,8 @@ Namespace Services
             run = DayCount(lastCoupon, settle, basis)
             period = PeriodDays(lastCoupon, nextCoupon, frequency, basis)
             toNext = If(basis = 0 OrElse basis = 4, period - run, (nextCoupon - settle).TotalDays)
+            lastCouponDate = lastCoupon
+            nextCouponDate = nextCoupon
         End Sub
 
         ''' <summary>The days of a coupon period: actual on basis 1, else a 365- or 360-day year's share.</summary>
@@ -242,10 +241,6 @@ Namespace Services
 
         Public Function GetFoBndTranDuplicate(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal AllocateUnit As Integer, ByVal CalcPrice As Decimal, ByVal CalcMargin As Decimal, ByVal CounterParty As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranDuplicate
             Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qFundCode", qFundCode)
-        End Function
-
-        Public Function GetFoBondFundView(ByVal FundGrpCode As String) As dsProBndFo.FoBndFundViewDataTable Implements IRadarBondService.GetFoBondFundView
-            Return FilteredFrom("FoBndPositionTrn", New dsProBndFo.FoBndFundViewDataTable, "qFundGrpCode", FundGrpCode)
         End Function
 
         Public Function GetFoBondStockView(ByVal StockCode As String) As dsProBndFo.FoBndStockViewDataTable Implements IRadarBondService.GetFoBondStockView

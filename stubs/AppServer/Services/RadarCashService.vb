@@ -93,10 +93,6 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetCashByFundGrp(ByVal FundGrpCode As String) As DsProCshFo.FoCshFundViewDataTable Implements IRadarCashService.GetCashByFundGrp
-            Return FilteredFrom("FoCshPositionTrn", New DsProCshFo.FoCshFundViewDataTable, "qFundGrpCode", FundGrpCode)
-        End Function
-
         Public Function GetCashFlowBySettlementLegFlagCurr(ByVal arg0 As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCashFlowBySettlementLegFlagCurr
             Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable)
         End Function
@@ -166,10 +162,6 @@ Namespace Services
 
         Public Function GetCshFlowByIDDateFundNType(ByVal arg0 As String, ByVal TBDate As Date, ByVal KeyValue As String, ByVal arg3 As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCshFlowByIDDateFundNType
             Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "qFundCode", AllOr(KeyValue))
-        End Function
-
-        Public Function GetCshMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProCshFo.GetCshMstFundViewDataTable Implements IRadarCashService.GetCshMstFundView
-            Return Filtered(New DsProCshFo.GetCshMstFundViewDataTable, "qFundGrpCode", FundGrpCode)
         End Function
 
         Public Function GetCshProposeDealMatureToday(ByVal BizDate As Date, ByVal LazBizDate As Date, ByVal Currency As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarCashService.GetCshProposeDealMatureToday

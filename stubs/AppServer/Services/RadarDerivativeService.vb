@@ -88,16 +88,8 @@ Namespace Services
             Return Filtered(New DsProDevFo.spFoFWDGetCurHedgeDataDataTable, "qFundCode", FundCode)
         End Function
 
-        Public Function GetDEVMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProDevFo.sp_GetDevMstFundViewDataTable Implements IRadarDerivativeService.GetDEVMstFundView
-            Return Filtered(New DsProDevFo.sp_GetDevMstFundViewDataTable, "qFundGrpCode", FundGrpCode)
-        End Function
-
         Public Function GetFoCurOrdTrnByCurOrdID(ByVal qCurTrnID As String) As DsProDevFo.FoCurOrderTrnDataTable Implements IRadarDerivativeService.GetFoCurOrdTrnByCurOrdID
             Return Filtered(New DsProDevFo.FoCurOrderTrnDataTable, "qCurTrnID", qCurTrnID)
-        End Function
-
-        Public Function GetFoDEVMstFundView(ByVal FundGrpCode As String) As DsProDevFo.FoDevMstFundViewDataTable Implements IRadarDerivativeService.GetFoDEVMstFundView
-            Return Filtered(New DsProDevFo.FoDevMstFundViewDataTable, "qFundGrpCode", FundGrpCode)
         End Function
 
         Public Function GetFundAnalyticsData(ByVal FundCode As String, ByVal SamStartDate As Date, ByVal SamEndDate As Date, ByVal SimMethod As String) As dsProRskPa.spFundAnalyticsDataTable Implements IRadarDerivativeService.GetFundAnalyticsData

@@ -159,7 +159,12 @@ Namespace Services
         End Function
 
         Public Function GetAvgCostFCEQT_ByDateFundGrpStock(ByVal GetBoBizDate As Date, ByVal FundGrpCode As String, ByVal qStockCode As String) As Double Implements IRadarStockService.GetAvgCostFCEQT_ByDateFundGrpStock
-            Return 0
+            ' The average cost, in the funds' currency, of the group's funds' holdings of the stock on the date:
+            ' their cost (CostFC, else CostSC where only that is stored) over their units; 0 where none are held.
+            Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
+            Dim held As DataRow() = HoldingsOn(GetBoBizDate, "qStockCode", qStockCode).Where(Function(h) OfFunds(h, funds)).ToArray()
+            Dim units As Double = held.Sum(Function(h) Num(h("UnitFaceValue")))
+            Return If(units = 0, 0, held.Sum(Function(h) Num(h(If(h.Table.Columns.Contains("CostFC") AndAlso Not IsDBNull(h("CostFC")), "CostFC", "CostSC")))) / units)
         End Function
 
         Public Function GetAvgCostSCByAllFundDateStock(ByVal GetBoBizDate As Date, ByVal Stock As String) As Double Implements IRadarStockService.GetAvgCostSCByAllFundDateStock
@@ -404,15 +409,16 @@ Namespace Services
         Public Function GetFoTransByFundGrp(ByVal FundGrpCode As String, ByVal IndexBenchmark As String) As DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable Implements IRadarStockService.GetFoTransByFundGrp
             ' The stored equity orders of the group's funds (aaAAAFundGrpAssignSdf), which the fund view adds to the
             ' holdings, each with its stock's name, currency, asset class and sectors as the security master holds them
-            ' ("" where it holds none), the KLSE sector's name, rate 1 where none is stored, market value units x price
-            ' where none is stored, and 0 for what is not stored (allocation, index weight).
+            ' ("" where it holds none), the KLSE sector's name, rate 1 where none is stored, market value (where none is
+            ' stored) its allocated units x price where allocated, else its order's, and 0 for what is not stored
+            ' (allocation, index weight).
             Dim funds As String() = PlainRows("aaAAAFundGrpAssignSdf", "qFundGrpCode", If(FundGrpCode, "")).Rows.Cast(Of DataRow).Select(Function(g) Text(g("qFundCode"))).ToArray()
             Dim result As New DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable
             For Each order As DataRow In Table("FoEqtPositionTrn").Select().Where(Function(r) funds.Contains(Text(r("qFundCode")), StringComparer.OrdinalIgnoreCase))
                 Dim stock As String = Text(order("qStockCode"))
                 Dim field = Function(c As String) If(order.Table.Columns.Contains(c), Num(order(c)), 0)
                 Dim master = Function(c As String) Desc(c, "aaAAASecuritySdf", "qStockCode", stock)
-                result.Rows.Add(field("AlloPrice"), field("AlloQty"), If(field("ExchgRateSF") > 0, field("ExchgRateSF"), 1), If(field("OrderMV") <> 0, field("OrderMV"), field("OrderQty") * field("OrderPrice")),
+                result.Rows.Add(field("AlloPrice"), field("AlloQty"), If(field("ExchgRateSF") > 0, field("ExchgRateSF"), 1), If(field("OrderMV") <> 0, field("OrderMV"), If(field("AlloQty") > 0, field("AlloQty") * field("AlloPrice"), field("OrderQty") * field("OrderPrice"))),
                                 field("OrderPrice"), field("OrderQty"), master("qAssetClass"), master("qIntSector"), master("qKLSESector"), stock, Text(order("qTrnCode")),
                                 Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", master("qKLSESector")), master("StockCurrency"), master("StockName"), 0)
             Next
@@ -612,7 +618,8 @@ Namespace Services
         End Function
 
         Public Function GetMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date, ByVal ProductType As String, ByVal IndexBenchmark As String) As DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable Implements IRadarStockService.GetMstFundView
-            Return ListRows(New DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable, "qFundGrpCode", KeyOrAll(FundGrpCode), "qProductType", KeyOrAll(ProductType))
+            ' The stored holding rows of the view that are of the group's funds, in the product.
+            Return GroupRows(New DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable, FundGrpCode, "qProductType", KeyOrAll(ProductType))
         End Function
 
         Public Function GetMstStockView(ByVal StockCode As String, ByVal GetBoBizDate As Date) As DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable Implements IRadarStockService.GetMstStockView

@@ -1,0 +1,67 @@
+' Stand-in for the application server's RadarDerivativeService: the derivative fund view (DERIVATIVE > Fund View), from the store.
+Imports FendarenServiceRef.RS_RadarDerivative
+
+Namespace Services
+
+    Partial Public Class RadarDerivativeService
+
+        Public Function GetDEVMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProDevFo.sp_GetDevMstFundViewDataTable Implements IRadarDerivativeService.GetDEVMstFundView
+            ' The stored holding rows of the view that are of the group's funds.
+            Return GroupRows(New DsProDevFo.sp_GetDevMstFundViewDataTable, FundGrpCode)
+        End Function
+
+        ''' <summary>
+        ''' The derivative orders of the group's funds (not cancelled), which the fund view adds to the
+        ''' holdings: the currency forward orders (FoCurOrderTrn of product FWD) at their face value, maturity
+        ''' and reference price, and the linked note orders (FoLnkPositionTrn, product LNK) at their principal
+        ''' (else the principal ordered), settlement amount (else the principal), maturity and strike price.
+        ''' </summary>
+        Public Function GetFoDEVMstFundView(ByVal FundGrpCode As String) As DsProDevFo.FoDevMstFundViewDataTable Implements IRadarDerivativeService.GetFoDEVMstFundView
+            Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
+            Dim result As New DsProDevFo.FoDevMstFundViewDataTable
+            For Each order As DataRow In Table("FoCurOrderTrn").Select().Where(Function(r) OfFunds(r, funds) AndAlso Matches(r, {"qProductType", "FWD"}))
+                AddOrderRow(result, "FWD", order, Num(Stored(order, "DEV_FaceValue")), Stored(order, "SettledAmt"),
+                            If(IsDBNull(Stored(order, "DEV_MaturityDate")), Stored(order, "MaturityDate"), Stored(order, "DEV_MaturityDate")), Num(Stored(order, "RefPriceRetail")))
+            Next
+            For Each order As DataRow In Table("FoLnkPositionTrn").Select().Where(Function(r) OfFunds(r, funds))
+                Dim principal As Double = If(Num(Stored(order, "PrincipalAmt")) <> 0, Num(Stored(order, "PrincipalAmt")), Num(Stored(order, "OrderPrincipalAmt")))
+                AddOrderRow(result, "LNK", order, principal, If(Num(Stored(order, "SettleAmount")) <> 0, Num(Stored(order, "SettleAmount")), principal), Stored(order, "MaturityDate"), Num(Stored(order, "StrikePrice")))
+            Next
+            result.AcceptChanges()
+            Return result
+        End Function
+
+        ''' <summary>
+        ''' Adds the order to the fund view's orders at the amounts given, with its trade date, rate (1 where
+        ''' none is stored), derivative type (the order's, else the security's) and the security's name,
+        ''' currency, asset class and sector as its masters hold them (aaAAASecuritySdf, else aaDerSecurityPdf).
+        ''' </summary>
+        Private Shared Sub AddOrderRow(ByVal result As DsProDevFo.FoDevMstFundViewDataTable, ByVal productType As String, ByVal order As DataRow, ByVal faceValue As Double, ByVal settleAmount As Object, ByVal maturityDate As Object, ByVal refPrice As Double)
+            Dim stock As String = Text(order("qStockCode"))
+            Dim master = Function(c As String) SecurityField(stock, c, "aaDerSecurityPdf", "qStockCode")
+            Dim row As DataRow = result.NewRow()
+            row("qProductType") = productType
+            row("qStockCode") = stock
+            row("qDerType") = If(Text(Stored(order, "qDerType")), master("qDerType"))
+            row("StockName") = master("StockName")
+            row("StockCurrency") = master("StockCurrency")
+            row("qAssetClass") = master("qAssetClass")
+            row("qKLSESector") = master("qKLSESector")
+            row("SectorName") = Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", master("qKLSESector"))
+            row("TradeDate") = ToType(Stored(order, "TradeDate"), GetType(Date))
+            row("MaturityDate") = ToType(maturityDate, GetType(Date))
+            row("FaceValue") = faceValue
+            row("SettleAmount") = ToType(settleAmount, GetType(Double))
+            row("ExchgRateSF") = If(Num(Stored(order, "ExchgRateSF")) > 0, Num(Stored(order, "ExchgRateSF")), 1)
+            row("RefPriceRetail") = refPrice
+            result.Rows.Add(row)
+        End Sub
+
+        ''' <summary>The row's value of the column, DBNull where its table has no such column.</summary>
+        Private Shared Function Stored(ByVal row As DataRow, ByVal column As String) As Object
+            Return If(row.Table.Columns.Contains(column), row(column), DBNull.Value)
+        End Function
+
+    End Class
+
+End Namespace
