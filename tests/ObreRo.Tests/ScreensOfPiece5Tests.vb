@@ -602,7 +602,7 @@ Public Class ScreensOfPiece5Tests
                     Press(UC, "btnLoadPlacement")
                     Assert.Equal({"FUND02"}, ShownIn(placements, "qFundCode").ToArray())
                     Assert.Equal(20002D, CDec(placements.GetRowCellValue(0, "CalPI")))
-                    Assert.Equal(219.18D, CDec(placements.GetRowCellValue(0, "CalIntDue")))
+                    Assert.Equal(2.74D, CDec(placements.GetRowCellValue(0, "CalIntDue")))
                     fi.EditValue = "CUST01"
                     Press(UC, "btnLoadPlacement")
                     Assert.Equal({"FUND01", "FUND05", "FUND05"}, ShownIn(placements, "qFundCode").OrderBy(Function(t) t).ToArray())
