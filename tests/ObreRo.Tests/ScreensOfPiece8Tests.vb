@@ -641,9 +641,10 @@ Public Class ScreensOfPiece8Tests
                                                            Find(Of BaseEdit)(ucTemp, "cmbStockCode").EditValue = "MGS2030"
                                                            Press(ucTemp, "btnSearch")
                                                            Dim before As GridControl = Find(Of GridControl)(ucTemp, "gcHolBefore")
-                                                           Assert.Equal(New String() {"P8MP01", "P8MP02"}, ListedIn(before, "qMasterID").ToArray())
-                                                           ' Value change of +100 units on the first parcel.
-                                                           CType(before.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Select", True)
+                                                           ' (FUND02 also holds BAMST0201, the parcel Bond Analytic lists.)
+                                                           Assert.Equal(New String() {"BAMST0201", "P8MP01", "P8MP02"}, ListedIn(before, "qMasterID").ToArray())
+                                                           ' Value change of +100 units on parcel P8MP01.
+                                                           CType(before.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(1, "Select", True)
                                                            Find(Of BaseEdit)(ucTemp, "txtUnit").EditValue = "100"
                                                            Dim after As GridControl = Find(Of GridControl)(ucTemp, "gcHolAfter")
                                                            Assert.Equal(New String() {"P8MP01"}, ListedIn(after, "qMasterID").ToArray())

@@ -44,6 +44,26 @@ Namespace Services
             ' The front office deal (qBndTrnID) booked back-dated on the accounting date given, and marked uploaded (T).
             BndBackDatedTran(qFundCode, qStockCode, BndBuyTrnID, Cost, Proceed, FaceValue, AccInt, qTrnCode, TradeDate, ValueDate, AccDate, Text(Yield), qCPCode, Price, CrossTrade, qTranMethod,
                              MmEditRemark, LCD, NCD, ExchgRateSF, ParID, WSPrice, Text(WSYield), WSProfit, WSSettledValue, "", "", MaturityDate, qInvType)
+            ' Its position from the accounting date (a history row of that day): a purchase (..P) holds its units in the
+            ' parcel ParID as position BndBuyTrnID, valued at its cost; a sale (..S) leaves the position sold fewer units,
+            ' its cost and value in proportion.
+            If Not qTrnCode.EndsWith("S") Then
+                Upsert("BoAAAPositionMstHst", 2, "qMasterID", BndBuyTrnID, "HistoryDate", AccDate.Date, "ParcelID", ParID, "qFundCode", qFundCode, "qStockCode", qStockCode, "qProductType", "BND",
+                       "qInvType", qInvType, "UnitFaceValue", FaceValue, "CostSC", Cost, "MarketValueSC", Cost, "PurchaseDate", TradeDate, "MaturityDate", MaturityDate, "PurchaseYTM", Yield, "PriceCurr", Price,
+                       "LCD", LCD, "NCD", NCD, "ExchgRate", ExchgRateSF)
+            Else
+                Dim held As DataRow = HoldingsOn(AccDate, "qMasterID", BndBuyTrnID).FirstOrDefault()
+                If held IsNot Nothing AndAlso Num(held("UnitFaceValue")) > 0 Then
+                    Dim left As Double = Num(held("UnitFaceValue")) - FaceValue
+                    Dim position As New List(Of Object)
+                    For Each column As DataColumn In held.Table.Columns
+                        position.AddRange({column.ColumnName, held(column)})
+                    Next
+                    Dim share As Double = left / Num(held("UnitFaceValue"))
+                    position.AddRange({"HistoryDate", AccDate.Date, "UnitFaceValue", left, "CostSC", Num(held("CostSC")) * share, "MarketValueSC", Num(held("MarketValueSC")) * share})
+                    Upsert("BoAAAPositionMstHst", 2, New Object() {"qMasterID", BndBuyTrnID, "HistoryDate", AccDate.Date}.Concat(position).ToArray())
+                End If
+            End If
             If Store.Find("qBndTrnID", "FoBndPositionTrn", "qBndTrnID", qBndTrnID) IsNot Nothing Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", qBndTrnID, "Uploaded", "T")
         End Sub
 

@@ -7,22 +7,31 @@ Namespace Services
         Implements IRadarBondService
 
         Public Function AddFoBndTransaction(ByVal DTView As DataTable, ByVal BndStock As String, ByVal TranMethod As Integer, ByVal TranType As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal StockCurrency As String, ByVal Coupon As Decimal, ByVal CalcBuyYield As Double, ByVal CounterParty As String, ByVal CalcPrice As Double, ByVal PriceMax As Decimal, ByVal LCD As Date, ByVal NCD As Date, ByVal FrontBack As Boolean, ByVal MaturityDate As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal DealDate2 As Date, ByVal CalcPrice2 As Double, ByVal CrossTrade As Integer, ByVal PriceType As String, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal arg25 As Boolean, ByVal arg26 As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.AddFoBndTransaction
-            ' One order row per fund allocated, keyed by the row's instruction number; the rows saved are returned.
+            ' One order row per fund allocated, keyed by the row's instruction number; the rows saved are returned,
+            ' with what the back office books a deal by (ProcessingService.BndBackDatedTranwithUpdateStatus): the
+            ' position bought (a purchase is its own, BndBuyTrnID, in the parcel ParID of the save) or the parcel
+            ' sold (the BndBuyTrnID and ParcID of the holding row sent), its amounts, fees, rate and dates.
+            ' Uploaded is the row's limit check (F within its limits, AB/BB breached).
             Dim result As New dsProBndFo.FoBndPositionTrnDataTable
             ' The rows of one save are one order (parcel): the trade screens pick it by its ParID.
             Dim parID As String = NextNo("PAR")
+            Dim value As Func(Of DataRow, String, Object) = Function(r, c) If(DTView.Columns.Contains(c), r(c), DBNull.Value)
             For Each row As DataRow In DTView.Rows
                 If row.RowState = DataRowState.Deleted OrElse Not DTView.Columns.Contains("qFundCode") OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim trnID As String = If(DTView.Columns.Contains("InstructionID") AndAlso Text(row("InstructionID")) <> "", Text(row("InstructionID")), "BNDTRN" & Table("FoBndPositionTrn").Rows.Count + 1)
                 Dim units As Double = If(DTView.Columns.Contains("AllocateUnit"), Num(row("AllocateUnit")), 0)
                 Dim cost As Double = If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100)
                 Dim accrued As Double = If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0)
+                Dim sold As Boolean = Text(value(row, "BndBuyTrnID")) <> ""
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
-                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", cost,
+                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(DTView.Columns.Contains("Proceed"), Num(row("Proceed")), cost),
                        "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
                        "Uploaded", If(DTView.Columns.Contains("UpFlag"), Text(row("UpFlag")), ""), "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName,
-                       "qBndOrderID", trnID, "ParID", parID, "OrderUnitFaceValue", units, "Cost", cost, "BookValue", cost, "AccInt", accrued, "AccruedInt", accrued,
-                       "OrderPriceMin", CalcPrice, "OrderYield", CalcBuyYield, "OrderWSPrice", CalcPrice2, "OrderWSYield", 0, "LCD", LCD, "NCD", NCD)
+                       "qBndOrderID", trnID, "ParID", If(sold, Text(value(row, "ParcID")), parID), "OrderUnitFaceValue", units, "Cost", cost, "BookValue", cost, "AccInt", accrued, "AccruedInt", accrued,
+                       "OrderPriceMin", CalcPrice, "OrderYield", CalcBuyYield, "OrderWSPrice", CalcPrice2, "OrderWSYield", 0, "LCD", LCD, "NCD", NCD,
+                       "BndBuyTrnID", If(sold, Text(value(row, "BndBuyTrnID")), trnID), "qTranMethod", TranMethod, "ExchgRateSF", If(Num(value(row, "ExchangeRate")) > 0, Num(value(row, "ExchangeRate")), 1),
+                       "WSPrice", CalcPrice2, "WSYield", CalcBuyYield, "WSProfit", Num(value(row, "WSProfit")), "WSSettledValue", Num(value(row, "WSSettledValue")), "OtherFees", Num(value(row, "OtherFees")),
+                       "qInstructionID", If(Text(value(row, "InstructionID")), ""), "qInvType", If(Text(value(row, "qInvType")), ""), "AutoIncomeWithdrawal", If(Text(value(row, "AutoIncomeWithdrawal")), ""))
                 result.Merge(Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qBndTrnID", trnID))
             Next
             Return result
@@ -224,17 +233,25 @@ Namespace Services
             ' The orders (rows with an order number) whose Uploaded flag is one of the flags ("OA|OK"),
             ' matching the code, stock and fund patterns.
             Dim flags As String() = If(arg0, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
-            ' The amounts and dates the order screen computes with come typed.
+            ' The amounts and dates the order screen computes with come typed; its allocation amounts (fees, profit and
+            ' settled value) read 0 in an order stored without them, as they start in the allocation table (BndDTwithLimit).
+            Dim allocated As String() = {"OtherFees", "WSProfit", "WSSettledValue"}
             Dim result As DataTable = Table("FoBndPositionTrn").Clone()
             For Each column As DataColumn In result.Columns
-                If {"FaceValue", "Proceed", "BookValue", "AccInt", "Price", "Yield", "OrderPriceMin", "OrderPriceMax", "OrderYield", "OrderWSPrice", "OrderWSYield"}.Contains(column.ColumnName) Then column.DataType = GetType(Double)
+                If {"FaceValue", "Proceed", "BookValue", "AccInt", "Price", "Yield", "OrderPriceMin", "OrderPriceMax", "OrderYield", "OrderWSPrice", "OrderWSYield"}.Concat(allocated).Contains(column.ColumnName) Then column.DataType = GetType(Double)
                 If {"TradeDate", "ValueDate", "LCD", "NCD", "MaturityDate"}.Contains(column.ColumnName) Then column.DataType = GetType(Date)
             Next
             ' No AccruedInt: the order screen adds it to the order picked and takes a list without it as none picked.
             If result.Columns.Contains("AccruedInt") Then result.Columns.Remove("AccruedInt")
             Filtered(result, "qTrnCode", arg1, "qStockCode", arg2, "qFundCode", arg3)
             For Each row As DataRow In result.Select()
-                If Not result.Columns.Contains("Uploaded") OrElse Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) OrElse Not result.Columns.Contains("qBndOrderID") OrElse If(Text(row("qBndOrderID")), "") = "" Then result.Rows.Remove(row)
+                If Not result.Columns.Contains("Uploaded") OrElse Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) OrElse Not result.Columns.Contains("qBndOrderID") OrElse If(Text(row("qBndOrderID")), "") = "" Then
+                    result.Rows.Remove(row)
+                    Continue For
+                End If
+                For Each column As String In allocated.Where(Function(c) result.Columns.Contains(c) AndAlso IsDBNull(row(c)))
+                    row(column) = 0.0
+                Next
             Next
             result.AcceptChanges()
             Return result
@@ -304,11 +321,13 @@ Namespace Services
         End Function
 
         Public Function LoadBondHoldingbyStock(ByVal StockCode As String, ByVal AccDate As Date, ByVal TValue As Integer, ByVal Action As String, ByVal Backdated As Integer) As DataTable Implements IRadarBondService.LoadBondHoldingbyStock
-            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+            ' Every fund's parcels of the bond held on the accounting date (the holding form lists them to sell).
+            Return BondHoldings(StockCode, Nothing, AccDate, TValue, Action)
         End Function
 
         Public Function LoadBondHoldingbyStocknFund(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal BKValue As Integer, ByVal arg4 As String) As DataTable Implements IRadarBondService.LoadBondHoldingbyStocknFund
-            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+            ' The fund's parcels of the bond held on the date (an instruction's sale is made from them).
+            Return BondHoldings(BndStock, qFundCode, DealDate, BKValue, arg4)
         End Function
 
         ''' <summary>Sets the trade's trade matching (Omgeo) flag.</summary>

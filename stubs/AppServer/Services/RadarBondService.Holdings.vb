@@ -1,0 +1,47 @@
+' Stand-in for the application server: RadarBondService's bond holdings, as the sell screens list them to sell from.
+
+Namespace Services
+
+    Partial Public Class RadarBondService
+
+        ''' <summary>
+        ''' The parcels of the bond held (by the fund, where one is named) on the accounting date: each position's
+        ''' last history row up to that day (BoAAAPositionMstHst) with units left, oldest purchase first. A row
+        ''' names its position (qMasterID, also BndBuyTrnID, the purchase a sale is booked against), its parcel
+        ''' (ParcelID, also ParcID), purchase date, units held (TTLUnit), market value, units frozen as repo
+        ''' collateral (BoCshCollateralMstTrn), price, purchase yield and the fund's unit trust flag, and comes
+        ''' in the allocation table of the sell grid with the fund's veto and limit room (BndDTwithLimit).
+        ''' </summary>
+        Private Function BondHoldings(ByVal stockCode As String, ByVal fundCode As String, ByVal accDate As Date, ByVal days As Integer, ByVal action As String) As DataTable
+            Dim result As New DataTable("BoAAAPositionMstHst")
+            For Each column As String In {"qMasterID", "BndBuyTrnID", "ParcelID", "ParcID", "qFundCode", "qStockCode", "qInvType"}
+                result.Columns.Add(column, GetType(String))
+            Next
+            For Each column As String In {"TTLUnit", "NewMarketValueSC", "TotalFreezeUnit", "PriceCurr", "PurchaseYTM"}
+                result.Columns.Add(column, GetType(Double))
+            Next
+            result.Columns.Add("PurchaseDate", GetType(Date))
+            result.Columns.Add("MaturityDate", GetType(Date))
+            result.Columns.Add("UTFlag", GetType(Integer))
+            Dim held As IEnumerable(Of DataRow) = HoldingsOn(accDate, "qStockCode", stockCode, "qFundCode", If(String.IsNullOrEmpty(fundCode), Nothing, fundCode)).Where(Function(r) Num(r("UnitFaceValue")) > 0)
+            For Each position As DataRow In held.OrderBy(Function(r) Text(r("PurchaseDate"))).ThenBy(Function(r) Text(r("qMasterID")))
+                Dim row As DataRow = result.NewRow()
+                For Each column As String In {"qMasterID", "ParcelID", "qFundCode", "qStockCode", "qInvType", "PurchaseDate", "MaturityDate", "PriceCurr", "PurchaseYTM"}
+                    If position.Table.Columns.Contains(column) Then row(column) = ToType(position(column), result.Columns(column).DataType)
+                Next
+                row("BndBuyTrnID") = row("qMasterID")
+                row("ParcID") = row("ParcelID")
+                row("TTLUnit") = Num(position("UnitFaceValue"))
+                row("NewMarketValueSC") = If(position.Table.Columns.Contains("MarketValueSC"), Num(position("MarketValueSC")), 0)
+                row("TotalFreezeUnit") = Table("BoCshCollateralMstTrn").Select().Where(Function(c) Matches(c, {"qMasterID", Text(position("qMasterID"))})).Sum(Function(c) Num(c("FaceValue")))
+                row("UTFlag") = CInt(Num(Desc("UTFlag", "aaAAAFundSdf", "qFundCode", Text(position("qFundCode")))))
+                result.Rows.Add(row)
+            Next
+            BndDTwithLimit(result, stockCode, "S", days, accDate, action, False, False)
+            result.AcceptChanges()
+            Return result
+        End Function
+
+    End Class
+
+End Namespace
