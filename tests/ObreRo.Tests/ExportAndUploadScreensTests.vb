@@ -77,10 +77,10 @@ Public Class ExportAndUploadScreensTests
         Tab(UC, "Cash Flow Projection",
             Sub()
                 Press(UC, "btnLoad")
-                cumulative = PivotCells(UC, "FUNDCP", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
-                redemption = PivotCells(UC, "FUNDCP", "Redemption", "2026-03-02", "2026-03-03", "2026-03-04")
+                cumulative = PivotCells(UC, "FUND04", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
+                redemption = PivotCells(UC, "FUND04", "Redemption", "2026-03-02", "2026-03-03", "2026-03-04")
                 Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
-                daily = PivotCells(UC, "FUNDCP", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
+                daily = PivotCells(UC, "FUND04", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
             End Sub)
         Assert.Equal({"100", "75", "100"}, cumulative)
         Assert.Equal({"", "-10", "-10"}, redemption)
@@ -98,11 +98,11 @@ Public Class ExportAndUploadScreensTests
         Tab(UC, "Cash Flow Projection",
             Sub()
                 Press(UC, "btnLoad")
-                DoubleClickPivot(UC, "FUNDCD", "2026-03-02")
+                DoubleClickPivot(UC, "FUND02", "2026-03-02")
                 Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
-                daily = PivotCells(UC, "FUNDCD", "Placement", "2026-03-02", "2026-03-03")
+                daily = PivotCells(UC, "FUND02", "Placement", "2026-03-02", "2026-03-03")
                 WhenShown(Of FormRCCashProjectionDrillDown)(Sub(f) drilled = CType(Find(Of GridControl)(f, "GridControl1").DataSource, DataTable))
-                DoubleClickPivot(UC, "FUNDCD", "2026-03-02")
+                DoubleClickPivot(UC, "FUND02", "2026-03-02")
             End Sub)
         Assert.Equal({"To show details, you must uncheck Cumalative Running Total."}, Messages.ToArray())
         Assert.Equal({"380", "80"}, daily)
@@ -127,7 +127,7 @@ Public Class ExportAndUploadScreensTests
             Dim sheet = book.Worksheet(1)
             Dim header = sheet.Row(1).CellsUsed().Select(Function(c) c.GetString()).ToList()
             Assert.Equal({"Fund Name", "Fund Code", "Stock Currency", "Category"}, header.Take(4).ToArray())
-            Dim placement = sheet.RowsUsed().Single(Function(r) r.Cell(2).GetString() = "FUNDCP" AndAlso r.Cell(4).GetString() = "Placement")
+            Dim placement = sheet.RowsUsed().Single(Function(r) r.Cell(2).GetString() = "FUND04" AndAlso r.Cell(4).GetString() = "Placement")
             Dim lastDate As Integer = header.IndexOf(header.Last(Function(h) h.StartsWith("2026-03-04"))) + 1
             Assert.Equal(100.0, placement.Cell(lastDate - 2).GetDouble())
             Assert.Equal(75.0, placement.Cell(lastDate - 1).GetDouble())

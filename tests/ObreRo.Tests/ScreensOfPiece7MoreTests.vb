@@ -58,13 +58,13 @@ Public Class ScreensOfPiece7MoreTests
                                                 Press(_uc, "BtnExcel")
                                             End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({"Sinar Timur Berhad"}, StocksIn(grp1))
+        Assert.Equal({"Axiata Group Berhad"}, StocksIn(grp1))
         Assert.Equal(1000D, CDec(grp1.Rows(0)("FUND01")))
         Assert.Equal(500D, CDec(grp1.Rows(0)("FUND02")))
-        Assert.Equal({"Bayu Laut Berhad"}, StocksIn(grp2))
+        Assert.Equal({"Genting Berhad"}, StocksIn(grp2))
         Using stream As New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.Read)
             Dim sheet As NPOI.SS.UserModel.ISheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheetAt(0)
-            Assert.Equal("Sinar Timur Berhad", sheet.GetRow(1).GetCell(0).StringCellValue)
+            Assert.Equal("Axiata Group Berhad", sheet.GetRow(1).GetCell(0).StringCellValue)
         End Using
     End Sub
 
@@ -72,7 +72,7 @@ Public Class ScreensOfPiece7MoreTests
     <Fact>
     Public Sub BondOverviewShowsOnlyTheGroupsBonds()
         Dim shown As List(Of DataTable) = OverviewOf("BND", "Bond-Overall View", "GRP01", "GRP02")
-        Assert.Equal({"Sinar Timur 4.35% 2030"}, StocksIn(shown(0)))
+        Assert.Equal({"Malaysian Government Securities 2030"}, StocksIn(shown(0)))
         Assert.Equal(200000D, CDec(shown(0).Rows(0)("FUND01")))
         Assert.Empty(StocksIn(shown(1)))
     End Sub
@@ -81,7 +81,7 @@ Public Class ScreensOfPiece7MoreTests
     <Fact>
     Public Sub CashOverviewShowsOnlyTheGroupsCash()
         Dim shown As List(Of DataTable) = OverviewOf("CSH", "Cash-Overall View", "GRP01")
-        Assert.Equal({"Fixed deposit MYR Gamma Bank"}, StocksIn(shown(0)))
+        Assert.Equal({"Fixed deposit MYR CUST01"}, StocksIn(shown(0)))
         Assert.Equal(75000D, CDec(shown(0).Rows(0)("FUND02")))
     End Sub
 
@@ -94,8 +94,8 @@ Public Class ScreensOfPiece7MoreTests
         WaitWindowAsSubMainMakesIt()
         Dim agent As String = "AG" & Guid.NewGuid().ToString("N").Substring(0, 6)
         For Each i As Integer In {1, 2}
-            AppServer.Store.Insert("v_BoAAAPositionTrnXtra", "qEventTrxID", agent & "T" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", "SBLS7" & i, "qCPCode", agent, "AccDate", New Date(2026, 10, 31), "MonthEndDate", New Date(2026, 10, 31), "SCNetProceed", 100D * i, "TranExpenses", 0D, "CshRollOverFlag", 2)
-            AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", agent & "T" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", "SBLS7" & i, "qCPCode", agent)
+            AppServer.Store.Insert("v_BoAAAPositionTrnXtra", "qEventTrxID", agent & "T" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", {"1155", "5347"}(i - 1), "qCPCode", agent, "AccDate", New Date(2026, 10, 31), "MonthEndDate", New Date(2026, 10, 31), "SCNetProceed", 100D * i, "TranExpenses", 0D, "CshRollOverFlag", 2)
+            AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", agent & "T" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", {"1155", "5347"}(i - 1), "qCPCode", agent)
         Next
         Dim _uc As New ObreRo.UcRSBLBillingEvents
         Dim listed As List(Of String) = Nothing, status As List(Of String) = Nothing
@@ -168,7 +168,7 @@ Public Class ScreensOfPiece7MoreTests
         SignIn()
         Dim agent As String = "AG" & Guid.NewGuid().ToString("N").Substring(0, 6)
         For Each i As Integer In {1, 2}
-            AppServer.Store.Insert("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", agent & "U" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", "SBLS7" & i, "qProductType", "SBL", "qCPCode", agent, "AccDate", New Date(2026, 10, 31), "SCNetProceed", 100D * i, "qBankAccNo", "ACC7SBL")
+            AppServer.Store.Insert("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", agent & "U" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", {"1155", "5347"}(i - 1), "qProductType", "SBL", "qCPCode", agent, "AccDate", New Date(2026, 10, 31), "SCNetProceed", 100D * i, "qBankAccNo", "BANKAC01")
         Next
         Dim _uc As New ObreRo.UcRSBLSettlement
         Dim listed As List(Of String) = Nothing, adjusted As Object = Nothing, after As List(Of String) = Nothing, noTick As String() = Nothing

@@ -189,7 +189,7 @@ Public Class ScreensOfPiece8Tests
         Tab(ucTemp, "Income Distribution Method", Sub()
                                                       Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
                                                       Dim stocks As List(Of String) = ListedIn(grid, "qStockCode")
-                                                      Assert.Equal(2, stocks.Where(Function(c) c = "P8UTF").Count())
+                                                      Assert.Equal(2, stocks.Where(Function(c) c = "UTF002").Count())
                                                   End Sub)
     End Sub
 
@@ -449,7 +449,7 @@ Public Class ScreensOfPiece8Tests
         SignIn()
         Dim ucTemp As New UcRPP2PNotesTran
         Tab(ucTemp, "P2P Notes Transaction Screen", Sub()
-                                                        Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "P8P2P"
+                                                        Find(Of BaseEdit)(ucTemp, "cmbFundCode").EditValue = "FUND04"
                                                         Press(ucTemp, "btnSearch")
                                                         Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GridMst")
                                                         Assert.Equal(New String() {"P8M001", "P8M002"}, ListedIn(grid, "qMasterID").ToArray())
@@ -542,13 +542,13 @@ Public Class ScreensOfPiece8Tests
                             Dim ofDay As String() = Nothing
                             WhenShown(Of FormSPPIPassFailReport)(Sub(report)
                                                                      Dim grid As GridControl = Find(Of GridControl)(report, "GridData")
-                                                                     ofDay = ListedIn(grid, "qStockCode").Where(Function(c) c.StartsWith("P8BND")).OrderBy(Function(c) c).ToArray()
+                                                                     ofDay = ListedIn(grid, "qStockCode").Where(Function(c) {"MGS2030", "BORD2031", "BND96"}.Contains(c)).OrderBy(Function(c) c).ToArray()
                                                                      Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                                     failed = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qStockCode"))).Where(Function(c) c.StartsWith("P8BND")).ToArray()
+                                                                     failed = Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, "qStockCode"))).Where(Function(c) {"MGS2030", "BORD2031", "BND96"}.Contains(c)).ToArray()
                                                                  End Sub)
                             Press(frmTemp, "BtnSPPIPassFailReport")
-                            Assert.Equal(New String() {"P8BND1", "P8BND2"}, ofDay)
-                            Assert.Equal(New String() {"P8BND2"}, failed)
+                            Assert.Equal(New String() {"BORD2031", "MGS2030"}, ofDay)
+                            Assert.Equal(New String() {"BORD2031"}, failed)
                         End Sub)
     End Sub
 

@@ -48,7 +48,7 @@ Public Class ServerOperationsATests
     Public Sub GeneratedSblBillingIsListedAsBilled()
         SignIn()
         Dim agent As String = UniqueCode("AG")
-        AppServer.Store.Insert("SBLBillingAmountTrn", "qEventTrxID", agent & "P", "qMasterID", agent & "M", "qFundCode", "FUND01", "qStockCode", "SBLS7A", "qCPCode", agent,
+        AppServer.Store.Insert("SBLBillingAmountTrn", "qEventTrxID", agent & "P", "qMasterID", agent & "M", "qFundCode", "FUND01", "qStockCode", "1155", "qCPCode", agent,
                                "AccDate", New Date(2026, 11, 30), "MonthEndDate", New Date(2026, 11, 30), "BillingAmt", 450.75D, "SCNetProceed", 450.75D, "TranExpenses", 0D,
                                "SettCurrency", "MYR", "CurrExchgRate", 1D, "CshRollOverFlag", "0")
         Dim _uc As New UcRSBLBillingEvents

@@ -32,8 +32,8 @@ Public Class ServerOperationsCTests
         SignIn()
         Dim agent As String = Unique("AG"), pending As String = Unique("POLP"), matched As String = Unique("POLM")
         For Each entry In {({pending, "P"}), ({matched, "M"})}
-            AppServer.Store.Insert("Lod_Main", "AgentCode", agent, "AccPolicyNo", entry(0), "ProductCode", "UTF001", "ClientCode", "C001", "CovenantCode", "COV01",
-                                   "qFundCode", "C001WO", "Status", entry(1), "KeyInBy", "admin", "KeyInDate", Date.Today, "EffectiveDate", Date.Today)
+            AppServer.Store.Insert("Lod_Main", "AgentCode", agent, "AccPolicyNo", entry(0), "ProductCode", "UTF001", "ClientCode", "P0901", "CovenantCode", "COV01",
+                                   "qFundCode", "P0901WO", "Status", entry(1), "KeyInBy", "admin", "KeyInDate", Date.Today, "EffectiveDate", Date.Today)
         Next
         Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
         Dim uc As New ObreRo.UcRAGLodgement
@@ -64,8 +64,8 @@ Public Class ServerOperationsCTests
         SignIn()
         Dim agent As String = Unique("AG"), policy As String = Unique("OPCPOL"), lonely As String = policy & "X"
         Dim lodId As Integer = New Random().Next(700000, 799999)
-        AppServer.Store.Insert("Lod_Main", "AgentCode", agent, "AccPolicyNo", policy, "ProductCode", "UTF001", "ClientCode", "C001", "CovenantCode", "COVM1",
-                               "qFundCode", "C001WO", "Status", "P", "KeyInBy", "admin", "KeyInDate", Date.Today, "EffectiveDate", Date.Today)
+        AppServer.Store.Insert("Lod_Main", "AgentCode", agent, "AccPolicyNo", policy, "ProductCode", "UTF001", "ClientCode", "P0901", "CovenantCode", "COVM1",
+                               "qFundCode", "P0901WO", "Status", "P", "KeyInBy", "admin", "KeyInDate", Date.Today, "EffectiveDate", Date.Today)
         For Each entry In {({CStr(lodId), policy}), ({CStr(lodId + 1), lonely})}
             AppServer.Store.Insert("pvGetLodTranUploadPaidStatus", "LodID", entry(0), "AccPolicyNo", entry(1), "qStockCode", "UTF001", "CommissionAmount", 10, "ContributionAmount", 100,
                                    "ClientName", "Opc Client", "qAgentCode", "", "CovenantCode", "", "qFundCode", "", "Status", "P", "PaidStatus", "N", "KeyInBy", "admin", "KeyInDate", Date.Today)
