@@ -221,7 +221,8 @@ Public Module Store
     ''' a quoted text or a number (an expression the store can't work out is left out), and columns
     ''' may carry the one-letter alias of their table ("A.qFundCode"). The table may be a join ("T1 A Inner Join T2 C On
     ''' A.x=C.y ..."): the rows of the first table get the columns of the row each joined store table
-    ''' matches on its equalities (an inner join drops a row with none; a joined function is left out).
+    ''' matches on its equalities (an inner join drops a row with none; a joined function is left out),
+    ''' a column the first table also holds read through its alias ("C.CPName").
     ''' A date in quotes in the criteria is compared as the store keeps dates.
     ''' </summary>
     Public Function LookUp(Of T As DataTable)(ByVal result As T, ByVal fieldList As String, ByVal tableName As String, ByVal key As String, ByVal criteria As String, ByVal keyField As String, ByVal orderBy As String) As T
@@ -238,7 +239,7 @@ Public Module Store
                     name = name.Substring(0, equals).Trim()
                 End If
                 name = Unaliased(name).Trim("["c, "]"c)
-                expression = Unaliased(expression)
+                If Not source.Columns.Contains(expression) Then expression = Unaliased(expression)
                 Dim number As Decimal
                 If name = "" Then Continue For
                 If source.Columns.Contains(expression) Then
@@ -363,17 +364,19 @@ Public Module Store
             Next
             If pairs.Count = 0 OrElse pairs.Any(Function(p) Not joined.Columns.Contains(p(0)) OrElse Not other.Columns.Contains(p(1))) Then Continue For
             Dim inner As Boolean = Not kinds(i - 1).Value.Trim().StartsWith("left", StringComparison.OrdinalIgnoreCase)
-            Dim added As New List(Of DataColumn)
+            ' A column the rows so far already hold is added under the joined table's alias ("B.CPName").
+            Dim added As New List(Of Tuple(Of DataColumn, String))
             For Each column As DataColumn In other.Columns
-                If Not joined.Columns.Contains(column.ColumnName) Then added.Add(joined.Columns.Add(column.ColumnName, column.DataType))
+                Dim target As String = If(joined.Columns.Contains(column.ColumnName), joinAlias & "." & column.ColumnName, column.ColumnName)
+                If Not joined.Columns.Contains(target) Then added.Add(Tuple.Create(joined.Columns.Add(target, column.DataType), column.ColumnName))
             Next
             For Each row As DataRow In joined.Rows.Cast(Of DataRow).ToArray()
                 Dim match As DataRow = other.Rows.Cast(Of DataRow).FirstOrDefault(Function(o) o.RowState <> DataRowState.Deleted AndAlso pairs.All(Function(p) Not IsDBNull(row(p(0))) AndAlso Same(o(p(1)), Text(row(p(0))))))
                 If match Is Nothing Then
                     If inner Then joined.Rows.Remove(row)
                 Else
-                    For Each column As DataColumn In added
-                        row(column) = match(column.ColumnName)
+                    For Each column In added
+                        row(column.Item1) = match(column.Item2)
                     Next
                 End If
             Next

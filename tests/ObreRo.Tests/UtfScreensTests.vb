@@ -256,15 +256,17 @@ Public Class UtfScreensTests
         Assert.NotEqual("", CStr(StoreRows("FoUTFPositionTrn", "qUTFTrnID = '" & trnID & "'").Single()("qUTFOrderID")))
     End Sub
 
-    ' UTF > UTF Matching: the approved order picked from the listing is listed at its day's price;
-    ' a transaction with no units is refused, and once its units are entered both are matched.
+    ' UTF > UTF Matching: the counterparty list names the fund houses of the approved orders; the
+    ' approved order picked from the listing is listed at its day's price; a transaction with no
+    ' units is refused, and once its units are entered both are matched.
     <Fact>
     Public Sub UtfMatchingMatchesThePickedOrdersTransactionsOnceTheirUnitsAreSet()
         SignIn()
         Dim ucUTFMatch As New ObreRo.UcUTFMatching
-        Dim listed As List(Of String) = Nothing, price As Decimal = 0, refused As String() = Nothing
+        Dim listed As List(Of String) = Nothing, price As Decimal = 0, refused As String() = Nothing, fundHouse As Object = Nothing
         OpenTab(ucUTFMatch, "UTF Matching", Sub()
-                                                Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFMatch, "cmbCPCode").SetMyValue("FH5")
+                                                PickFromList(ucUTFMatch, "cmbCPCode", "FH5")
+                                                fundHouse = CType(Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFMatch, "cmbCPCode").Properties.DataSource, DataTable).Select("qCPCode = 'FH5'")(0)("CPName")
                                                 WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
                                                                                              Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
                                                                                              CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf("UTFM5-01")
@@ -283,6 +285,7 @@ Public Class UtfScreensTests
                                                 gv.SetRowCellValue(gv.FocusedRowHandle, gv.Columns("TranUnit"), 1000D)
                                                 Press(ucUTFMatch, "BtnSave")
                                             End Sub)
+        Assert.Equal("Mu Asset Management", fundHouse)
         Assert.Equal({"UTFM5T1", "UTFM5T2"}, listed.OrderBy(Function(x) x).ToArray())
         Assert.Equal(0.5D, price)
         Assert.Equal({"Unit / Amount cannot be zero. Please check highlighted rows."}, refused)
