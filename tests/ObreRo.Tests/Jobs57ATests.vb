@@ -113,7 +113,7 @@ Public Class Jobs57ATests
         Dim forward As String = UniqueCode("J57F"), note As String = UniqueCode("J57L")
         AppServer.Store.Insert("FoCurOrderTrn", "qCurTrnID", forward, "qFundCode", "FUND02", "qProductType", "FWD", "qStockCode", "FWD*USD*MYR*CUST01", "qTrnCode", "WO",
                                "TradeDate", New Date(2027, 2, 1), "DEV_MaturityDate", New Date(2027, 8, 2), "DEV_FaceValue", 75310, "RefPriceRetail", 4.15)
-        AppServer.Store.Insert("FoLnkPositionTrn", "qLnkTrnID", note, "qFundCode", "FUND02", "qStockCode", "DLN*MYR*BRK01", "qDerType", "DLN", "qTrnCode", "LP",
+        AppServer.Store.Insert("FoLnkPositionTrn", "qLnkTrnID", note, "qFundCode", "FUND02", "qStockCode", "DLN*MYR*B01", "qDerType", "DLN", "qTrnCode", "LP",
                                "TradeDate", New Date(2027, 2, 1), "MaturityDate", New Date(2027, 5, 3), "PrincipalAmt", 40270, "SettleAmount", 40270, "StrikePrice", 4.3, "ExchgRateSF", 1)
         Dim rows As DataTable
         Try
@@ -128,7 +128,7 @@ Public Class Jobs57ATests
         Assert.Equal(4.15D, CDec(fwd("RefPrice")))
         Assert.Equal(New Date(2027, 8, 2), CDate(fwd("MaturityDate")))
         Dim lnk As DataRow = Assert.Single(rows.Select("qProductType = 'LNK' AND UnitFaceValue = 40270"))
-        Assert.Equal("Dual currency investment MYR BRK01", CStr(lnk("StockName")))
+        Assert.Equal("Dual currency note MYR BRK01", CStr(lnk("StockName")))
         Assert.Equal("DEV", CStr(lnk("qAssetClass")))
         Assert.Equal("DLN", CStr(lnk("qDerType")))
         Assert.Equal(40270D, CDec(lnk("CostFC")))
