@@ -26,7 +26,8 @@ Public Class Jobs57ATests
     End Function
 
     ' EQUITY > Order Fund View: a pending sell is costed at the group's average cost of the stock
-    ' (FUND02's 5347 holdings, 440,450 for 39,500 units: 11.1506), an allocated sell stored without an
+    ' (FUND02's 5347 holdings, 440,450 for 39,500 units: 11.1506; FUND01's and FUND02's 6888, 126,760 for
+    ' 32,000 units: 3.96125), an allocated sell stored without an
     ' order price (ORD11F0002) is valued at its allocated units and price, and the pending orders carry
     ' their stocks' asset class.
     <Fact>
@@ -39,6 +40,7 @@ Public Class Jobs57ATests
         Assert.Equal(-20000 * CDbl(sell("AvgCost")), CDbl(sell("CostFC")), 2)
         Assert.Equal(-224000.0, CDbl(sell("MarketValueFC")))
         Assert.Equal(224000 - 20000 * CDbl(sell("AvgCost")), CDbl(sell("UnGnL")), 2)
+        Assert.Equal(3.96125, CDbl(Assert.Single(rows.Select("TTrade = 1 AND qStockCode = '6888' AND UnitFaceValue = -15000"))("AvgCost")), 5)
         Dim unpriced As DataRow = Assert.Single(rows.Select("TTrade = 1 AND qStockCode = '5347' AND UnitFaceValue = -5000"))
         Assert.Equal(-51000.0, CDbl(unpriced("MarketValueFC")))
         Assert.Equal({"EQT"}, rows.Select("TTrade = 1 AND qStockCode IN ('6888', '3182', '5225', '5819')").Select(Function(r) CStr(r("qAssetClass"))).Distinct().ToArray())
