@@ -102,12 +102,16 @@ Public Class EditorAndRibbonScreensTests
         closeWarning.Start()
         Try
             ' Closing the window afterwards asks to confirm the log-out: it is answered Yes.
+            ' (also after a step that failed, which the window closed then reports)
             RunModal(main, Sub()
-                               stepOnMain()
-                               Answers.Clear()
-                               For n As Integer = 1 To 3
-                                   Answers.Enqueue(DialogResult.Yes)
-                               Next
+                               Try
+                                   stepOnMain()
+                               Finally
+                                   Answers.Clear()
+                                   For n As Integer = 1 To 3
+                                       Answers.Enqueue(DialogResult.Yes)
+                                   Next
+                               End Try
                            End Sub)
         Finally
             StopDashboard(main)

@@ -279,35 +279,42 @@ Public Class PlatformServiceScreensTests
         AppServer.Store.Insert("FoBndPositionTrn", "qBndTrnID", tradeID, "qFundCode", "FUND01", "qStockCode", "1155", "OmgeoFlag", "MF")
         AppServer.Store.Insert("FoCTMMapStockPdf", "qExtCode", "MYL1155OO004", "qLocalCode", "1155", "SourceType", "ISIN")
         Dim oUC As New UCRPOmgeoAdapter
-        Dim statusFlag As String = Nothing
+        Dim statusFlag As String = Nothing, flagged As String = Nothing
         Dim afterSend As List(Of String) = Nothing, sampleFace As String = Nothing
-        OpenTab(oUC, "Omgeo Adapter", Sub()
-                                          Dim tabs As DevExpress.XtraTab.XtraTabControl = Find(Of DevExpress.XtraTab.XtraTabControl)(oUC, "XtraTabStatus")
-                                          tabs.SelectedTabPage = tabs.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "XtraTabPageTrade")
-                                          Find(Of RadioGroup)(oUC, "RgTradeType").SelectedIndex = 0
-                                          Press(oUC, "BtnSearchTrades")
-                                          Dim trades As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(oUC, "GridControlTrades").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                          Dim listed As List(Of String) = Enumerable.Range(0, trades.RowCount).Select(Function(i) Convert.ToString(trades.GetRowCellValue(i, "qBndTrnID"))).ToList()
-                                          Assert.Contains(tradeID, listed)
-                                          ' the sample trades waiting: new (MF) and failed at their first send (FN), with their figures
-                                          Assert.Contains("J39BNDTRN02", listed)
-                                          sampleFace = Convert.ToString(trades.GetRowCellValue(listed.IndexOf("J39BNDTRN01"), "FaceValue"))
-                                          trades.FocusedRowHandle = listed.IndexOf(tradeID)
-                                          trades.SelectRow(listed.IndexOf(tradeID))
-                                          Answers.Enqueue(DialogResult.Yes)
-                                          Press(oUC, "BtnSend")
-                                          afterSend = Enumerable.Range(0, trades.RowCount).Select(Function(i) Convert.ToString(trades.GetRowCellValue(i, "qBndTrnID"))).ToList()
-                                          tabs.SelectedTabPage = tabs.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "XtraTabPageStatus")
-                                          Press(oUC, "BtnSearchTrades")
-                                          Dim status As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(oUC, "GridControlStatus").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                          Dim row As Integer = Enumerable.Range(0, status.RowCount).First(Function(i) Convert.ToString(status.GetRowCellValue(i, "qBndTrnID")) = tradeID)
-                                          statusFlag = status.GetRowCellDisplayText(row, status.Columns("OmgeoFlag"))
-                                      End Sub)
+        ' The trade of the test's own (an equity's code, with no bond or dates) is taken out after, so
+        ' the bond screens that list the funds' trades don't meet it.
+        Try
+            OpenTab(oUC, "Omgeo Adapter", Sub()
+                                              Dim tabs As DevExpress.XtraTab.XtraTabControl = Find(Of DevExpress.XtraTab.XtraTabControl)(oUC, "XtraTabStatus")
+                                              tabs.SelectedTabPage = tabs.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "XtraTabPageTrade")
+                                              Find(Of RadioGroup)(oUC, "RgTradeType").SelectedIndex = 0
+                                              Press(oUC, "BtnSearchTrades")
+                                              Dim trades As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(oUC, "GridControlTrades").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                              Dim listed As List(Of String) = Enumerable.Range(0, trades.RowCount).Select(Function(i) Convert.ToString(trades.GetRowCellValue(i, "qBndTrnID"))).ToList()
+                                              Assert.Contains(tradeID, listed)
+                                              ' the sample trades waiting: new (MF) and failed at their first send (FN), with their figures
+                                              Assert.Contains("J39BNDTRN02", listed)
+                                              sampleFace = Convert.ToString(trades.GetRowCellValue(listed.IndexOf("J39BNDTRN01"), "FaceValue"))
+                                              trades.FocusedRowHandle = listed.IndexOf(tradeID)
+                                              trades.SelectRow(listed.IndexOf(tradeID))
+                                              Answers.Enqueue(DialogResult.Yes)
+                                              Press(oUC, "BtnSend")
+                                              afterSend = Enumerable.Range(0, trades.RowCount).Select(Function(i) Convert.ToString(trades.GetRowCellValue(i, "qBndTrnID"))).ToList()
+                                              tabs.SelectedTabPage = tabs.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "XtraTabPageStatus")
+                                              Press(oUC, "BtnSearchTrades")
+                                              Dim status As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(oUC, "GridControlStatus").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                              Dim row As Integer = Enumerable.Range(0, status.RowCount).First(Function(i) Convert.ToString(status.GetRowCellValue(i, "qBndTrnID")) = tradeID)
+                                              statusFlag = status.GetRowCellDisplayText(row, status.Columns("OmgeoFlag"))
+                                          End Sub)
+            flagged = CStr(StoreRows("FoBndPositionTrn", "qBndTrnID", tradeID).Single()("OmgeoFlag"))
+        Finally
+            AppServer.Store.Delete("FoBndPositionTrn", "qBndTrnID", tradeID)
+        End Try
         Assert.Contains("Selected trades successfully sent to Omgeo CTM", Messages)
         Assert.DoesNotContain(tradeID, afterSend)
         Assert.Equal("Pending Response(New)", statusFlag)
         Assert.Equal(1000000D, CDec(sampleFace))
-        Assert.Equal("RN", CStr(StoreRows("FoBndPositionTrn", "qBndTrnID", tradeID).Single()("OmgeoFlag")))
+        Assert.Equal("RN", flagged)
     End Sub
 
 End Class
