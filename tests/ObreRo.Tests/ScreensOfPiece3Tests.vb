@@ -169,7 +169,11 @@ Public Class ScreensOfPiece3Tests
     Public Sub CompanyWizardAddsACompanyThatTheListShowsOnceItsPageIsFilled()
         SignIn()
         Dim companyID As String = "C" & (DateTime.Now.Ticks Mod 100000000).ToString()
-        Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), companyID & ".png")
+        ' The logo stands in a folder of its own: Mono's file dialog, opened in the folder last chosen (often
+        ' the temporary folder), makes thumbnails of the images there, and one closed while it does so waits
+        ' for ever.
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), companyID)).FullName
+        Dim logo As String = IO.Path.Combine(folder, companyID & ".png")
         Using bmp As New System.Drawing.Bitmap(4, 4)
             bmp.Save(logo, System.Drawing.Imaging.ImageFormat.Png)
         End Using
@@ -210,8 +214,7 @@ Public Class ScreensOfPiece3Tests
                                     Assert.Equal(Convert.ToBase64String(IO.File.ReadAllBytes(logo)), Convert.ToString(saved("CompanyLogo")))
                                 End Sub)
         Finally
-            ' An image left in the temporary folder stalls Mono's file dialogs opened there later (thumbnails).
-            IO.File.Delete(logo)
+            IO.Directory.Delete(folder, True)
         End Try
     End Sub
 
