@@ -55,13 +55,12 @@ Namespace Services
                 Dim held As DataRow = HoldingsOn(AccDate, "qMasterID", BndBuyTrnID).FirstOrDefault()
                 If held IsNot Nothing AndAlso Num(held("UnitFaceValue")) > 0 Then
                     Dim left As Double = Num(held("UnitFaceValue")) - FaceValue
-                    Dim position As New List(Of Object)
-                    For Each column As DataColumn In held.Table.Columns
-                        position.AddRange({column.ColumnName, held(column)})
-                    Next
                     Dim share As Double = left / Num(held("UnitFaceValue"))
-                    position.AddRange({"HistoryDate", AccDate.Date, "UnitFaceValue", left, "CostSC", Num(held("CostSC")) * share, "MarketValueSC", Num(held("MarketValueSC")) * share})
-                    Upsert("BoAAAPositionMstHst", 2, New Object() {"qMasterID", BndBuyTrnID, "HistoryDate", AccDate.Date}.Concat(position).ToArray())
+                    Dim position As New List(Of Object) From {"qMasterID", BndBuyTrnID, "HistoryDate", AccDate.Date, "UnitFaceValue", left, "CostSC", Num(held("CostSC")) * share, "MarketValueSC", Num(held("MarketValueSC")) * share}
+                    For Each column As DataColumn In held.Table.Columns
+                        If Not {"qMasterID", "HistoryDate", "UnitFaceValue", "CostSC", "MarketValueSC"}.Contains(column.ColumnName) Then position.AddRange({column.ColumnName, held(column)})
+                    Next
+                    Upsert("BoAAAPositionMstHst", 2, position.ToArray())
                 End If
             End If
             If Store.Find("qBndTrnID", "FoBndPositionTrn", "qBndTrnID", qBndTrnID) IsNot Nothing Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", qBndTrnID, "Uploaded", "T")

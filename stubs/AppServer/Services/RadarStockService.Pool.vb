@@ -15,9 +15,19 @@ Namespace Services
 
         Private Shared ReadOnly s_PoolFees As String() = {"BrokerageFee", "StampDuty", "ClearingFee", "TransactionLevy", "VAT", "VATF", "SalesTax", "OtherFee"}
 
+        ''' <summary>The pool's funds (the active funds that follow a strategy).</summary>
+        Private Function PoolFunds() As String()
+            Return FundsOf("S", "").Select(Function(f) Text(f("qFundCode"))).ToArray()
+        End Function
+
+        ''' <summary>The trades named in the list ("101,205").</summary>
+        Private Shared Function TradeIDs(ByVal list As String) As String()
+            Return If(list, "").Split(","c).Select(Function(id) id.Trim()).Where(Function(id) id <> "").ToArray()
+        End Function
+
         ''' <summary>The pool's trades (as the store holds them) that the condition picks.</summary>
         Private Function PoolTrades(ByVal picked As Func(Of DataRow, Boolean)) As DataRow()
-            Dim funds As String() = FundsOf("S", "").Select(Function(f) Text(f("qFundCode"))).ToArray()
+            Dim funds As String() = PoolFunds()
             Return Table("FoEqtPositionTrn").Select().Where(Function(r) funds.Contains(Text(r("qFundCode")), StringComparer.OrdinalIgnoreCase) AndAlso PoolSide(r) <> "" AndAlso
                                                                 PoolFigure(r, "AlloQty") > 0 AndAlso Not (r.Table.Columns.Contains("Uploaded") AndAlso Same(r("Uploaded"), "C")) AndAlso picked(r)).ToArray()
         End Function
@@ -105,8 +115,8 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionTrnByMultipleStkTrnID(ByVal SelectedTranList As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByMultipleStkTrnID
-            ' The trades named in the list ("101,205").
-            Dim ids As String() = If(SelectedTranList, "").Split(","c).Select(Function(id) id.Trim()).Where(Function(id) id <> "").ToArray()
+            ' The trades named in the list.
+            Dim ids As String() = TradeIDs(SelectedTranList)
             Return TradeFigures(RowsWhere(New DsProEqtFo.FoEqtPositionTrnDataTable, Function(r) ids.Contains(Text(r("qStkTrnID")), StringComparer.OrdinalIgnoreCase)))
         End Function
 
@@ -128,7 +138,7 @@ Namespace Services
         ''' </summary>
         Public Function GetSubPoolFundAllocationView(ByVal StockCode As String, ByVal BuySell As String) As DsProEqtFo.sp_PoolSubPoolAllocationDataTable Implements IRadarStockService.GetSubPoolFundAllocationView
             Dim sell As Boolean = Same(BuySell, "SELL")
-            Dim pool As String() = FundsOf("S", "").Select(Function(f) Text(f("qFundCode"))).ToArray()
+            Dim pool As String() = PoolFunds()
             Dim result As New DsProEqtFo.sp_PoolSubPoolAllocationDataTable
             For Each assigned In Table("aaAAAFundGrpAssignSdf").Select().Where(Function(a) pool.Contains(Text(a("qFundCode")), StringComparer.OrdinalIgnoreCase)).GroupBy(Function(a) Text(a("qFundGrpCode")))
                 Dim funds As String() = assigned.Select(Function(a) Text(a("qFundCode"))).Distinct(StringComparer.OrdinalIgnoreCase).ToArray()
@@ -168,7 +178,7 @@ Namespace Services
             Dim pct As Double
             Double.TryParse(cashPct, NumberStyles.Number, CultureInfo.CurrentCulture, pct)
             Dim groups As String() = If(subPools, "").Split(","c).Select(Function(g) g.Trim()).Where(Function(g) g <> "").ToArray()
-            Dim funds As String() = FundsOf("S", "").Select(Function(f) Text(f("qFundCode"))).Where(Function(f) groups.Length = 0 OrElse
+            Dim funds As String() = PoolFunds().Where(Function(f) groups.Length = 0 OrElse
                 Table("aaAAAFundGrpAssignSdf").Select().Any(Function(a) Same(a("qFundCode"), f) AndAlso groups.Contains(Text(a("qFundGrpCode")), StringComparer.OrdinalIgnoreCase))).ToArray()
             Dim held As Double() = funds.Select(Function(f) If(sell, GetCurrentHolding(f, stockCode), CDbl(GetFundCashAvailable(f, "")))).ToArray()
             Dim unitCost As Double = If(unitsDone = 0, 0, netProceed / unitsDone)
@@ -224,8 +234,8 @@ Namespace Services
         End Function
 
         Public Sub UpdateAllocatedPoolTradeByMultipleStkTrnID(ByVal SelectedTranList As String) Implements IRadarStockService.UpdateAllocatedPoolTradeByMultipleStkTrnID
-            ' The trades named in the list ("101,205") are marked allocated.
-            Dim ids As String() = If(SelectedTranList, "").Split(","c).Select(Function(id) id.Trim()).Where(Function(id) id <> "").ToArray()
+            ' The trades named in the list are marked allocated.
+            Dim ids As String() = TradeIDs(SelectedTranList)
             MarkPoolTrades(Table("FoEqtPositionTrn").Select().Where(Function(r) ids.Contains(Text(r("qStkTrnID")), StringComparer.OrdinalIgnoreCase)).ToArray(), "1")
         End Sub
 

@@ -391,9 +391,9 @@ Namespace Services
             ' ("" where it holds none), the KLSE sector's name, rate 1 where none is stored, market value (where none is
             ' stored) its allocated units x price where allocated, else its order's, and 0 for what is not stored
             ' (allocation, index weight).
-            Dim funds As String() = PlainRows("aaAAAFundGrpAssignSdf", "qFundGrpCode", If(FundGrpCode, "")).Rows.Cast(Of DataRow).Select(Function(g) Text(g("qFundCode"))).ToArray()
+            Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
             Dim result As New DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable
-            For Each order As DataRow In Table("FoEqtPositionTrn").Select().Where(Function(r) funds.Contains(Text(r("qFundCode")), StringComparer.OrdinalIgnoreCase))
+            For Each order As DataRow In Table("FoEqtPositionTrn").Select().Where(Function(r) funds.Contains(If(Text(r("qFundCode")), "").Trim()))
                 Dim stock As String = Text(order("qStockCode"))
                 Dim field = Function(c As String) If(order.Table.Columns.Contains(c), Num(order(c)), 0)
                 Dim master = Function(c As String) Desc(c, "aaAAASecuritySdf", "qStockCode", stock)

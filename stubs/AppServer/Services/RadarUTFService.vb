@@ -407,8 +407,8 @@ Namespace Services
         '''   is 0.
         ''' - The chart's charge code (_AgentChargeCodeSdf) gives the upfront charge: the fixed amount and
         '''   rate of the first tier whose threshold the gross amount doesn't pass (beyond them all, the
-        '''   last tier set), within the code's minimum and maximum. A rate typed over it (Override) takes
-        '''   the tier's rate. Without a charge code (ChargeCode "0") the rate sent is the upfront rate.
+        '''   last tier set), within the code's minimum and maximum. A rate typed over it (Override) is used
+        '''   in place of the tier's rate. Without a charge code (ChargeCode "0") the rate sent is the upfront rate.
         ''' - The campaign, while it runs on the value date, adds its upfront and commission adjustment
         '''   rates (the commission one on the campaign's calculation basis).
         ''' - The upfront charge's tax is the rate of tax code UPF in force for the unit trust's country.
