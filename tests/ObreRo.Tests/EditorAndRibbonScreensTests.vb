@@ -100,6 +100,8 @@ Public Class EditorAndRibbonScreensTests
                                           Next
                                       End Sub
         closeWarning.Start()
+        ' Answers an earlier test queued for boxes that never came are not this window's.
+        Answers.Clear()
         Try
             ' Closing the window afterwards asks to confirm the log-out: it is answered Yes.
             ' (also after a step that failed, which the window closed then reports)

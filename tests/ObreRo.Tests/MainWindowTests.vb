@@ -34,6 +34,8 @@ Public Class MainWindowTests
                                           Next
                                       End Sub
         closeWarning.Start()
+        ' Answers an earlier test queued for boxes that never came are not this window's.
+        Answers.Clear()
         Answers.Enqueue(DialogResult.Yes)
         RunModal(main, stepOnMain)
         StopDashboard(main)
