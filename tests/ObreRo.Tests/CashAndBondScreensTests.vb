@@ -105,8 +105,8 @@ Public Class CashAndBondScreensTests
     ' PORTFOLIO > Cash Deal Entry: the screen opens clean; Save with the fields empty asks nothing and
     ' saves nothing; the financial institution and money market type are picked from their lists, and
     ' the settlement currency left gives the fund's custodian for it and its fee; a back-dated
-    ' placement works out its interest (1,000,000 at 3.65% for 30 days of a 365-day year) and,
-    ' answered Yes, reaches the server with it and the screen is cleared; Edit lists the fund's deals
+    ' FD placement works out its interest (1,000,000 at 3.65% for 30 days of a 365-day year) and,
+    ' answered Yes, reaches the server with it under its code FP and the screen is cleared; Edit lists the fund's deals
     ' of that trade date, and the deal picked loads again for update.
     <Fact>
     Public Sub CashDealEntryWorksOutTheInterestOfABackDatedPlacementAndSavesIt()
@@ -122,7 +122,7 @@ Public Class CashAndBondScreensTests
                                            afterEmptySave = Messages.ToArray()
                                            Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
                                            Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND01")
-                                           Find(Of ComboBoxEdit)(uc, "CmdTranCode").SelectedIndex = 0
+                                           Find(Of ComboBoxEdit)(uc, "CmdTranCode").SelectedIndex = 1
                                            PickFromList(uc, "CmbFI", "CPP5", Controls.ButtonPredefines.Combo)
                                            fiListed = CType(Find(Of LookUpEdit)(uc, "CmbFI").Properties.DataSource, DataTable).Rows.Count
                                            PickFromList(uc, "cmbMMType", "FDP", Controls.ButtonPredefines.Combo)
@@ -154,7 +154,7 @@ Public Class CashAndBondScreensTests
                                                                                           Press(f, "btnEdit")
                                                                                       End Sub)
                                            Press(uc, "btnEdit")
-                                           reloaded = String.Join(" ", Find(Of TextEdit)(uc, "txtTrnID").Text, Find(Of TextEdit)(uc, "txtAmount").Text, Find(Of CalcEdit)(uc, "calcIntRate").Value, Find(Of RichTextBox)(uc, "rtbRemarks").Text)
+                                           reloaded = String.Join(" ", Find(Of TextEdit)(uc, "txtTrnID").Text, Find(Of TextEdit)(uc, "txtAmount").Text, Find(Of CalcEdit)(uc, "calcIntRate").Value, Find(Of RichTextBox)(uc, "rtbRemarks").Text, Find(Of ComboBoxEdit)(uc, "CmdTranCode").Text)
                                        End Sub)
         Assert.Empty(onOpen)
         Assert.Empty(afterEmptySave)
@@ -165,7 +165,7 @@ Public Class CashAndBondScreensTests
         Assert.Contains(ObreRo.MainMdl.MYLanguage.Str_RecordSaved, Messages)
         Assert.Equal("", amountAfter)
         Dim saved = StoreRows("BoCshEventTrn").Single(Function(r) Convert.ToString(r("Remarks")) = remark)
-        Assert.Equal({"FUND01", "FDP*MYR*CPP5", "CPP5", "S5A-ACC-01"}, {saved("qFundCode"), saved("qStockCode"), saved("qCPCode"), saved("qBankAccNo")}.Select(Function(v) Convert.ToString(v)).ToArray())
+        Assert.Equal({"FP", "FUND01", "FDP*MYR*CPP5", "CPP5", "S5A-ACC-01"}, {saved("qTrnCode"), saved("qFundCode"), saved("qStockCode"), saved("qCPCode"), saved("qBankAccNo")}.Select(Function(v) Convert.ToString(v)).ToArray())
         Assert.Equal(1000000D, CDec(saved("UnitFaceValue")))
         Assert.Equal(3000D, CDec(saved("Interest")))
         Assert.Equal(0.0365D, CDec(saved("TranYTM")))
@@ -173,7 +173,7 @@ Public Class CashAndBondScreensTests
         Assert.Contains(CStr(saved("qEventTrxID")), listedIds)
         Assert.All(listedFunds, Sub(f) Assert.Equal("FUND01", f))
         Assert.All(listedDates, Sub(d) Assert.Equal(bizDay.AddDays(-30).ToString("yyyy-MM-dd"), d))
-        Assert.Equal(CStr(saved("qEventTrxID")) & " 1000000 3.65 " & remark, reloaded)
+        Assert.Equal(CStr(saved("qEventTrxID")) & " 1000000 3.65 " & remark & " FP - FD Placement", reloaded)
     End Sub
 
     ' The sheet TOMSUpload of an .xls file with its cells changed: {column letter, row number, value}.
