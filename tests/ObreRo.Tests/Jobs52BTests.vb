@@ -32,7 +32,8 @@ Public Class Jobs52BTests
     End Function
 
     ' UTF > UTF Order Grouping > Email to Fund House (the form its button opens; the screen keeps the
-    ' button hidden): fund group GRP02 lists FUND03's grouped orders (not its pending order), and Confirm
+    ' button hidden): fund group GRP02 lists FUND03's grouped orders (not its pending order) under the
+    ' mail setting UTFEMAIL, and Confirm
     ' (Excel) mails their slip: an .eml in the server's Outbox.
     <Fact>
     Public Sub EmailToFundHouseMailsTheGroupsGroupedOrders()
@@ -41,10 +42,11 @@ Public Class Jobs52BTests
         IO.Directory.CreateDirectory(outbox)
         Dim before As String() = IO.Directory.GetFiles(outbox, "*.eml")
         Dim f As New ObreRo.FormEmailToFundHouse
-        Dim listed As List(Of String) = Nothing
+        Dim listed As List(Of String) = Nothing, sendTo As String = Nothing
         OpenDialog(f, Sub()
                           f.cmbFundGrpCode.SetMyValue("GRP02")
                           listed = ListedIn(f.GridControl1, "qStockCode").Zip(ListedIn(f.GridControl1, "qTrnCode"), Function(s, t) s & " " & t).ToList()
+                          sendTo = f.txtSendTo.Text
                           f.txtSubject.Text = "Orders GRP02"
                           f.txtSendTo.Text = "dealing@fundhouse.example"
                           f.txtLine1.Text = "Please find our orders below."
@@ -52,6 +54,8 @@ Public Class Jobs52BTests
                           f.btnConfirm.PerformClick()
                       End Sub)
         ' (other tests may group more of the group's orders)
+        ' the mail's setting UTFEMAIL fills the recipient
+        Assert.Equal("operations@fendaren.example", sendTo)
         Assert.Contains("UTF001 UP", listed)
         Assert.Contains("UTF001 US", listed)
         Assert.Contains("Sent!", Messages)

@@ -370,7 +370,7 @@ Public Class ScreensOfPiece3Tests
         Assert.DoesNotContain("FUND01", offered)
         Assert.Contains("FUND02", offered)
         Assert.Equal({"Please insert Attribute Value for  : FUND02 ", "Report Attribute Changes Saved."}, Messages.ToArray())
-        Dim saved As String() = StoreRows("aaAAARptAttributeSdf").Where(Function(r) Convert.ToString(r("Attribute")) = "RISKCLASS").Select(Function(r) r("qRptAttGrp").ToString() & ":" & r("qFundCode").ToString() & "=" & r("Value").ToString()).OrderBy(Function(x) x).ToArray()
+        Dim saved As String() = StoreRows("aaAAARptAttributeSdf").Where(Function(r) Convert.ToString(r("Attribute")) = "RISKCLASS" AndAlso Convert.ToString(r("qRptAttGrp")) = "FUND").Select(Function(r) r("qRptAttGrp").ToString() & ":" & r("qFundCode").ToString() & "=" & r("Value").ToString()).OrderBy(Function(x) x).ToArray()
         Assert.Equal({"FUND:FUND01=HIGH", "FUND:FUND02=LOW"}, saved)
     End Sub
 

@@ -61,7 +61,9 @@ Namespace Services
         End Function
 
         Public Function GetaaAAAManagerSdfByIntExt(ByVal arg0 As Integer) As dsSDFGeneral.aaAAAMngSdfDataTable Implements ISDFGeneralService.GetaaAAAManagerSdfByIntExt
-            Return Filtered(New dsSDFGeneral.aaAAAMngSdfDataTable)
+            ' 0: the internal managers (InternalExternal 0); otherwise the external ones (both callers, the
+            ' external transaction processing and the underlying upload, list external managers).
+            Return RowsWhere(New dsSDFGeneral.aaAAAMngSdfDataTable, Function(r) r.Table.Columns.Contains("InternalExternal") AndAlso Not IsDBNull(r("InternalExternal")) AndAlso (CInt(r("InternalExternal")) = 0) = (arg0 = 0))
         End Function
 
         Public Function GetaaAAAMngExtMapCashCPPdf() As dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable Implements ISDFGeneralService.GetaaAAAMngExtMapCashCPPdf
@@ -69,7 +71,7 @@ Namespace Services
         End Function
 
         Public Function GetaaAAAMngExtMapCashCPPdfByExtMgrCPCode(ByVal Code As String) As dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable Implements ISDFGeneralService.GetaaAAAMngExtMapCashCPPdfByExtMgrCPCode
-            Return Filtered(New dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable)
+            Return Filtered(New dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable, "qExtMgrCPCode", Code)
         End Function
 
         Public Function GetaaAAAMngExtMapCashCPPdfByStockCodeExtMgrCPCode(ByVal StockCode As String, ByVal qExtMgrCPCode As String) As dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable Implements ISDFGeneralService.GetaaAAAMngExtMapCashCPPdfByStockCodeExtMgrCPCode
@@ -85,11 +87,11 @@ Namespace Services
         End Function
 
         Public Function GetEmailSetting(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSetting
-            Return Filtered(New dsSDFGeneral._EmailSettingDataTable)
+            Return Rows(New dsSDFGeneral._EmailSettingDataTable, "qEmailID", arg0)
         End Function
 
         Public Function GetEmailSettingbyID(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSettingbyID
-            Return Filtered(New dsSDFGeneral._EmailSettingDataTable)
+            Return Rows(New dsSDFGeneral._EmailSettingDataTable, "qEmailID", arg0)
         End Function
 
         Public Function GetFileUploadOptionSdf() As dsSDFGeneral.aaAAAFileUploadOptionSdfDataTable Implements ISDFGeneralService.GetFileUploadOptionSdf
@@ -109,11 +111,14 @@ Namespace Services
         End Function
 
         Public Function GetspGetCRExportDistinctValue(ByVal RptID As String, ByVal Param As String, ByVal ParamVal As String, ByVal arg3 As Integer) As dsSDFGeneral.spGetCRExportDistinctValueDataTable Implements ISDFGeneralService.GetspGetCRExportDistinctValue
-            Return Filtered(New dsSDFGeneral.spGetCRExportDistinctValueDataTable)
+            ' Plain stand-in: the keys a report is split by for its export are the report server's own set-up
+            ' (as SplitReportPreviewByKeyAndExport, which exports none here); none is stored: no keys.
+            Return New dsSDFGeneral.spGetCRExportDistinctValueDataTable
         End Function
 
         Public Function GetStockRptAttributeByAttribute(ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetStockRptAttributeByAttribute
-            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable)
+            ' The wizard stores a stock's attribute under the group SEC.
+            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable, "qRptAttGrp", "SEC", "Attribute", ReportAttribute)
         End Function
 
         Public Sub InsertGeneralStaticSdHst(ByVal DTHST As dsSDFGeneral.aaAAAGeneralStaticHstDataTable) Implements ISDFGeneralService.InsertGeneralStaticSdHst

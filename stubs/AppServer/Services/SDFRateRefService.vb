@@ -65,11 +65,40 @@ Namespace Services
         End Function
 
         Public Function GetLastUploadIndexDate(ByVal arg0 As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable Implements ISDFRateRefService.GetLastUploadIndexDate
-            Return Filtered(New dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable)
+            ' Each benchmark's last date, up to the date given, with a value among the index and rate values
+            ' stored (one row a date, one column a benchmark, as UpdateIndicesOrRate stores them).
+            Dim result As New dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable
+            Dim values As DataTable = PlainRows("spGetPivotBenchmarkData")
+            If Not values.Columns.Contains("Dates") Then Return result
+            For Each column As DataColumn In values.Columns
+                If {"Dates", "ValueDate", "Description"}.Contains(column.ColumnName) Then Continue For
+                Dim dates = values.Rows.Cast(Of DataRow).Where(Function(r) Not IsDBNull(r(column)) AndAlso Text(r(column)) <> "" AndAlso Not IsDBNull(r("Dates"))).Select(Function(r) CDate(ToType(r("Dates"), GetType(Date)))).Where(Function(d) d <= arg0).ToList()
+                If dates.Count > 0 Then result.Rows.Add(column.ColumnName, dates.Max())
+            Next
+            Return result
         End Function
 
         Public Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal arg4 As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable Implements ISDFRateRefService.GetPivotIndexData
-            Return Filtered(New dsSDFRateRef.spGetPivotBenchmarkDataDataTable)
+            ' The values stored of the benchmarks asked (BMList "A|B"), one row a date from StartDate to EndDate.
+            Dim result As New dsSDFRateRef.spGetPivotBenchmarkDataDataTable
+            result.Columns.Add("Dates", GetType(Date))
+            Dim benchmarks As String() = BMList.Split("|"c).Select(Function(b) b.Trim()).Where(Function(b) b <> "").ToArray()
+            For Each benchmark As String In benchmarks
+                result.Columns.Add(benchmark, GetType(Decimal))
+            Next
+            Dim values As DataTable = PlainRows("spGetPivotBenchmarkData")
+            If Not values.Columns.Contains("Dates") Then Return result
+            For Each stored As DataRow In values.Select("", "Dates")
+                If Not InRange(stored, "Dates", StartDate, EndDate) Then Continue For
+                Dim row As DataRow = result.NewRow()
+                row("Dates") = ToType(stored("Dates"), GetType(Date))
+                For Each benchmark As String In benchmarks.Where(Function(b) stored.Table.Columns.Contains(b))
+                    If Text(stored(benchmark)) <> "" Then row(benchmark) = ToType(stored(benchmark), GetType(Decimal))
+                Next
+                If benchmarks.Any(Function(b) Not IsDBNull(row(b))) Then result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetPriceByDate(ByVal StartDate As Date) As dsSDFRateRef.aaAAAPriceSdfDataTable Implements ISDFRateRefService.GetPriceByDate
