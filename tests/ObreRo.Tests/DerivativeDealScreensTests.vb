@@ -93,26 +93,37 @@ Public Class DerivativeDealScreensTests
         Assert.False(checkedAfter)
     End Sub
 
-    ' PORTFOLIO > Trade Matching: Refresh lists each CTM broker of the trade day with its state
-    ' (allocations matched, waiting at CTM, or none) and counts the fund codes CTM sent that map to
-    ' no fund; a broker not on CTM is not listed. CTM Report opens the report viewer
+    ' PORTFOLIO > Trade Matching: Refresh lists each CTM broker with trades of the trade day (ours, or
+    ' allocations CTM sent) with its state (allocations matched, waiting at CTM, or none) and counts
+    ' the fund codes CTM sent that map to no fund; a CTM broker with no trade that day (DDSBRK2 until
+    ' it deals) and a broker not on CTM are not listed. CTM Report opens the report viewer
     ' (FormRRDxReportViewer) on the matched trades.
     <Fact>
     Public Sub TradeMatchingListsBrokersByStateAndOpensTheCtmReport()
         SignIn()
         Dim uc As New ObreRo.UCRPTradeMatchingList
-        Dim brokers As DataTable = Nothing, reportTitle As String = Nothing
-        OpenTab(uc, "Trade Matching", Sub()
-                                          Find(Of DevExpress.XtraEditors.DateEdit)(uc, "DtTradeDate").DateTime = New Date(2026, 12, 1)
-                                          Press(uc, "BtnRefresh")
-                                          brokers = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "GridBroker").DataSource, DataTable)
-                                          WhenShown(Of ObreRo.FormRRDxReportViewer)(Sub(f) reportTitle = f.Text)
-                                          Press(uc, "BtnCTMReport")
-                                          Dim waited As Date = Date.Now
-                                          While reportTitle Is Nothing AndAlso Date.Now < waited.AddSeconds(5)
-                                              Application.DoEvents()
-                                          End While
-                                      End Sub)
+        Dim brokers As DataTable = Nothing, reportTitle As String = Nothing, before As List(Of String) = Nothing
+        Dim trade As String = "CTMP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            OpenTab(uc, "Trade Matching", Sub()
+                                              Find(Of DevExpress.XtraEditors.DateEdit)(uc, "DtTradeDate").DateTime = New Date(2026, 12, 1)
+                                              Press(uc, "BtnRefresh")
+                                              before = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "GridBroker"), "qCPCode")
+                                              AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", trade, "qOrderID", trade, "qCPCode", "DDSBRK2", "qFundCode", "FUND04", "qStockCode", "1155", "qTrnCode", "SP",
+                                                                     "TradeDate", New Date(2026, 12, 1), "OrderQty", 1000, "OrderPrice", 9.5, "ExchgRateSF", 1)
+                                              Press(uc, "BtnRefresh")
+                                              brokers = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "GridBroker").DataSource, DataTable)
+                                              WhenShown(Of ObreRo.FormRRDxReportViewer)(Sub(f) reportTitle = f.Text)
+                                              Press(uc, "BtnCTMReport")
+                                              Dim waited As Date = Date.Now
+                                              While reportTitle Is Nothing AndAlso Date.Now < waited.AddSeconds(5)
+                                                  Application.DoEvents()
+                                              End While
+                                          End Sub)
+        Finally
+            AppServer.Store.Delete("FoEqtPositionTrn", "qStkTrnID", trade)
+        End Try
+        Assert.Equal({"DDSBRK1", "DDSBRK3"}, before.Where(Function(cp) cp.StartsWith("DDSBRK")).OrderBy(Function(cp) cp).ToArray())
         Dim stateOf = Function(cp As String) CStr(brokers.Select("qCPCode = '" & cp & "'")(0)("Status"))
         Assert.Equal("Ready", stateOf("DDSBRK1"))
         Assert.Equal("Pending", stateOf("DDSBRK2"))

@@ -120,8 +120,8 @@ Public Class PortfolioAndTranServiceScreensTests
 
     ' PORTFOLIO > Transaction > Front Office Fee Adjustment (RadarStockService): with no stock chosen
     ' there is nothing to save; a stock lists its trades not yet uploaded; a brokerage fee typed in
-    ' and its VAT at the broker's country's rate of the trade date (250 at 8% is 20) lower the net
-    ' proceeds, are saved with the trade (a matched trade marked for re-sending) and are listed again.
+    ' and its VAT at the broker's country's rate of the trade date (250 at 8% is 20) add to the cost
+    ' of a buy (its proceeds stored negative: -60,000 becomes -60,270), are saved with the trade (a matched trade marked for re-sending) and are listed again.
     <Fact>
     Public Sub FeeAdjustmentSavesABrokerageFeeThatTheTradeListShows()
         SignIn()
@@ -147,14 +147,14 @@ Public Class PortfolioAndTranServiceScreensTests
                 End Sub)
         Assert.Equal({FendarenMultilingual.Class_EN_US.Str_NotDateSaved}, emptyMessages)
         Assert.Equal({"STK11F0001", "STK11F0002"}, listed.OrderBy(Function(t) t).ToArray())
-        Assert.Equal(99730D, netProceed)
+        Assert.Equal(-60270D, netProceed)
         Assert.Contains("Adjustment Saved Successfully.", Messages)
         Dim saved As DataRow = AppServer.Store.Table("FoEqtPositionTrn").Select("qStkTrnID = 'STK11F0001'")(0)
         Assert.Equal(250D, CDec(saved("BrokerageFee")))
         Assert.Equal(20D, CDec(saved("VAT")))
         Assert.Equal("PA", CStr(saved("OmgeoFlag")))
         Assert.Equal("RA", CStr(AppServer.Store.Table("FoEqtPositionTrn").Select("qStkTrnID = 'STK11F0002'")(0)("OmgeoFlag")))
-        Assert.Equal(99730D, CDec(relisted.Select("qStkTrnID = 'STK11F0001'")(0)("NetProceed")))
+        Assert.Equal(-60270D, CDec(relisted.Select("qStkTrnID = 'STK11F0001'")(0)("NetProceed")))
         Assert.Equal(250D, CDec(relisted.Select("qStkTrnID = 'STK11F0001'")(0)("BrokerageFee")))
     End Sub
 

@@ -529,30 +529,38 @@ Public Class ScreensOfPiece4Tests
     <Fact>
     Public Sub EquityStockViewSumsTheFundsHoldingsAndOpenOrdersOfAStock()
         SignIn()
+        ' FUND03 lends 5,000 of its 6888 (an SBL position of its own).
+        Dim lent As String = "SBL" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", lent, "qFundCode", "FUND03", "qStockCode", "6888", "qProductType", "SBL", "UnitFaceValue", -5000, "HistoryDate", New Date(2026, 12, 1))
         Dim screen As New UcRPStockView
         screen.Set_ProductType("EQT")
-        OpenTab(screen, "Equity-Stock View", Sub()
-                                                 Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("6888")
-                                                 Assert.Equal("MYR - Axiata Group Berhad", Find(Of Control)(screen, "TxtStockName").Text)
-                                                 Dim grid As GridView = View(screen, "GridFund")
-                                                 ' The fund's holding and the two sale orders (negative units at the order price).
-                                                 Assert.Equal(3, grid.RowCount)
-                                                 Assert.Equal("25,000.00", Find(Of LabelControl)(screen, "LblUnits").Text)
-                                                 Assert.Equal("107,500.00", Find(Of LabelControl)(screen, "LblMV").Text)
-                                                 Dim holding As Integer = FindRow(grid, "qFundCode", "FUND03")
-                                                 Assert.Equal(2.63, CDbl(grid.GetRowCellValue(holding, "MVP")))
-                                                 Assert.Equal(5.0, CDbl(grid.GetRowCellValue(holding, "UnGnLP")))
-                                                 Dim sale As Integer = FindRow(grid, "qFundCode", "FUND01")
-                                                 Assert.Equal(-15000.0, CDbl(grid.GetRowCellValue(sale, "UnitFaceValue")))
-                                                 Assert.Equal(-0.12, CDbl(grid.GetRowCellValue(sale, "MVP")))
-                                                 ' 5347: FUND02's sale of 5,000 is costed at the fund's average cost of the day
-                                                 ' before, its holdings' 440,450 over 39,500 units.
-                                                 Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("5347")
-                                                 grid = View(screen, "GridFund")
-                                                 Dim fundSale As Integer = FindRow(grid, "UnitFaceValue", -5000.0)
-                                                 Assert.Equal(11.1506D, CDec(grid.GetRowCellValue(fundSale, "AvgCost")))
-                                                 Assert.Equal(-55753.16D, CDec(grid.GetRowCellValue(fundSale, "CostSC")))
-                                             End Sub)
+        Try
+            OpenTab(screen, "Equity-Stock View", Sub()
+                                                     Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("6888")
+                                                     Assert.Equal("MYR - Axiata Group Berhad", Find(Of Control)(screen, "TxtStockName").Text)
+                                                     Dim grid As GridView = View(screen, "GridFund")
+                                                     ' The fund's holding and the two sale orders (negative units at the order price).
+                                                     Assert.Equal(3, grid.RowCount)
+                                                     Assert.Equal("25,000.00", Find(Of LabelControl)(screen, "LblUnits").Text)
+                                                     Assert.Equal("107,500.00", Find(Of LabelControl)(screen, "LblMV").Text)
+                                                     Dim holding As Integer = FindRow(grid, "qFundCode", "FUND03")
+                                                     Assert.Equal(2.63, CDbl(grid.GetRowCellValue(holding, "MVP")))
+                                                     Assert.Equal(5.0, CDbl(grid.GetRowCellValue(holding, "UnGnLP")))
+                                                     Assert.Equal(-5000.0, CDbl(grid.GetRowCellValue(holding, "SBLUnit")))
+                                                     Dim sale As Integer = FindRow(grid, "qFundCode", "FUND01")
+                                                     Assert.Equal(-15000.0, CDbl(grid.GetRowCellValue(sale, "UnitFaceValue")))
+                                                     Assert.Equal(-0.12, CDbl(grid.GetRowCellValue(sale, "MVP")))
+                                                     ' 5347: FUND02's sale of 5,000 is costed at the fund's average cost of the day
+                                                     ' before, its holdings' 440,450 over 39,500 units.
+                                                     Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("5347")
+                                                     grid = View(screen, "GridFund")
+                                                     Dim fundSale As Integer = FindRow(grid, "UnitFaceValue", -5000.0)
+                                                     Assert.Equal(11.1506D, CDec(grid.GetRowCellValue(fundSale, "AvgCost")))
+                                                     Assert.Equal(-55753.16D, CDec(grid.GetRowCellValue(fundSale, "CostSC")))
+                                                 End Sub)
+        Finally
+            AppServer.Store.Delete("BoAAAPositionMstHst", "qMasterID", lent)
+        End Try
         Assert.Empty(Messages)
     End Sub
 

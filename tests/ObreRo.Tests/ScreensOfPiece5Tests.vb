@@ -116,7 +116,8 @@ Public Class ScreensOfPiece5Tests
         Assert.Equal({MainMdl.MYLanguage.Str_Done, MainMdl.MYLanguage.Str_Done}, Messages.ToArray())
     End Sub
     ' SBL > Lending | Borrowing Transaction: Search lists the outstanding SBL parcels of every fund and
-    ' security, ZO shown as lent and any other code as borrowed; with the fund left blank Search lists nothing new.
+    ' security, ZO shown as lent and ZI as borrowed, not the other transactions that carry a parcel ID
+    ' (FX deals); with the fund left blank Search lists nothing new.
     <Fact>
     Public Sub SblTransactionListShowsLendingAndBorrowingOnSearch()
         SignIn()
@@ -128,6 +129,7 @@ Public Class ScreensOfPiece5Tests
                     Dim parcels As List(Of String) = ShownIn(view, "ParcelID")
                     Assert.Equal("Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "TranType")))
                     Assert.Equal("Borrowed From", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0002"), "TranType")))
+                    Assert.DoesNotContain("FXG-S5H-01", parcels)
 
                     AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND02", "qStockCode", "5347", "qTrnCode", "ZO")
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("")

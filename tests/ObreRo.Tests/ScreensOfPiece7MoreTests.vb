@@ -160,15 +160,17 @@ Public Class ScreensOfPiece7MoreTests
         Assert.Equal("October lending fee", CStr(AppServer.Store.Table("BoAAAPositionTrn").Select("qMasterID = 'SBLM10-01'").Single()("Remarks")))
     End Sub
 
-    ' SBL > Billing Settlement: lists the unsettled SBL billings; an adjustment
+    ' SBL > Billing Settlement: lists the unsettled SBL billings due by the settlement date (not one
+    ' payable after it); an adjustment
     ' beyond the company's tolerance is refused and set back; Save with nothing ticked settles
     ' nothing; the ticked billing is settled and leaves the list.
     <Fact>
     Public Sub SblSettlementSettlesTheTickedBillingOnly()
         SignIn()
         Dim agent As String = "AG" & Guid.NewGuid().ToString("N").Substring(0, 6)
-        For Each i As Integer In {1, 2}
-            AppServer.Store.Insert("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", agent & "U" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", {"1155", "5347"}(i - 1), "qProductType", "SBL", "qCPCode", agent, "AccDate", New Date(2026, 10, 31), "SCNetProceed", 100D * i, "qBankAccNo", "BANKAC01")
+        For Each i As Integer In {1, 2, 3}
+            AppServer.Store.Insert("pv_BoAAAPositionTrnSelectUnSettleTrn", "qEventTrxID", agent & "U" & i, "qMasterID", agent & "M" & i, "qFundCode", "FUND01", "qStockCode", {"1155", "5347", "4707"}(i - 1), "qProductType", "SBL", "qCPCode", agent, "AccDate", New Date(2026, 10, 31),
+                                   "PayDate", If(i = 3, FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 1), New Date(2026, 11, 3)), "SCNetProceed", 100D * i, "qBankAccNo", "BANKAC01")
         Next
         Dim _uc As New ObreRo.UcRSBLSettlement
         Dim listed As List(Of String) = Nothing, adjusted As Object = Nothing, after As List(Of String) = Nothing, noTick As String() = Nothing
@@ -190,12 +192,13 @@ Public Class ScreensOfPiece7MoreTests
                                            End Sub)
         Assert.Contains(agent & "U1", listed)
         Assert.Contains(agent & "U2", listed)
+        Assert.DoesNotContain(agent & "U3", listed)
         Assert.DoesNotContain("STLH19C01", listed)
         Assert.Single(noTick)
         Assert.Equal(200D, CDec(adjusted))
         Assert.Contains(agent & "U1", after)
         Assert.DoesNotContain(agent & "U2", after)
-        Assert.Equal({agent & "U1"}, AppServer.Store.Table("pv_BoAAAPositionTrnSelectUnSettleTrn").Select("qCPCode = '" & agent & "' AND ISNULL(SettFlag, '0') <> '1'").Select(Function(r) CStr(r("qEventTrxID"))).ToArray())
+        Assert.Equal({agent & "U1", agent & "U3"}, AppServer.Store.Table("pv_BoAAAPositionTrnSelectUnSettleTrn").Select("qCPCode = '" & agent & "' AND ISNULL(SettFlag, '0') <> '1'", "qEventTrxID").Select(Function(r) CStr(r("qEventTrxID"))).ToArray())
     End Sub
 
     ' DERIVATIVE > Currency Forward Rollover: Download without a fund lists nothing; with the cycle

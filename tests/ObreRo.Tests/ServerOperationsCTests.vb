@@ -137,10 +137,12 @@ Public Class ServerOperationsCTests
     ' EQUITY > Order (multi fund) > Pool Order > Withdrawal: a full withdrawal of a fund sells what it
     ' holds (its position on the latest date held, 1,500), at the stock's last price (2.50), and the
     ' pool's order summary lists the sells; withdrawn again, the fund's orders are replaced once the
-    ' overwrite is confirmed, not doubled.
+    ' overwrite is confirmed, not doubled. The sample fund FUND01 sells its 6888 and 3182 at their last
+    ' prices (4.10, 2.20).
     <Fact>
     Public Sub FullWithdrawalOfAFundListsItsHoldingsSoldInThePoolOrders()
         SignIn()
+        Dim sampleOrders = Function() AppServer.Store.Table("RTCOrderList").Select().Where(Function(r) r.Table.Columns.Contains("Withdrawal") AndAlso Convert.ToString(r("qFundCode")) = "FUND01" AndAlso Convert.ToBoolean(r("Withdrawal"))).ToArray()
         Dim fund As String = Unique("WF"), stock As String = Unique("WS")
         For Each held In {New With {.Day = New Date(2026, 12, 1), .Units = 1000}, New With {.Day = New Date(2026, 12, 8), .Units = 1500}}
             AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", "M" & fund, "qFundCode", fund, "qStockCode", stock, "qProductType", "EQT", "HistoryDate", held.Day, "UnitFaceValue", held.Units, "CostSC", held.Units * 2)
@@ -158,6 +160,8 @@ Public Class ServerOperationsCTests
                                                  Press(withdrawal, "BtnWithdraw")
                                                  Answers.Enqueue(DialogResult.Yes)
                                                  Press(withdrawal, "BtnWithdraw")
+                                                 Find(Of FendarenControls.FendarenLookUpEdit)(withdrawal, "CmbFundCode").SetMyValue("FUND01")
+                                                 Press(withdrawal, "BtnWithdraw")
                                              End Sub)
                                          Press(pool, "BtnWithdrawal")
                                          summary = CType(Find(Of GridControl)(pool, "GridOrderSummary").DataSource, DataTable).Copy()
@@ -166,11 +170,20 @@ Public Class ServerOperationsCTests
                                  Find(Of ComboBoxEdit)(uc, "CmbTradingMode").SelectedIndex = 2
                                  Press(uc, "BtnStrategy")
                              End Sub)
-        Assert.Equal({"Withdrawal Order(s) Generated.", "Withdrawal Orders for Fund: " & fund & " has been generated, do you want to overwrite it?" & vbCrLf & "This will reset all allocation details.", "Withdrawal Order(s) Generated."}, Messages.ToArray())
+        Dim fund01 As String() = sampleOrders().Select(Function(r) Convert.ToString(r("qStockCode")) & "/" & CDec(r("OrderQty")) & "/" & CDec(r("OrderMV"))).OrderBy(Function(o) o).ToArray()
+        ' the sample fund's orders would be listed by the pool order screens of later tests
+        For Each order As DataRow In sampleOrders()
+            order.Table.Rows.Remove(order)
+        Next
+        For Each line As DataRow In AppServer.Store.Table("PoolOrderSummary").Select("qStockCode IN ('1155', '6888', '3182')")
+            line.Table.Rows.Remove(line)
+        Next
+        Assert.Equal({"Withdrawal Order(s) Generated.", "Withdrawal Orders for Fund: " & fund & " has been generated, do you want to overwrite it?" & vbCrLf & "This will reset all allocation details.", "Withdrawal Order(s) Generated.", "Withdrawal Order(s) Generated."}, Messages.ToArray())
         Dim sold As DataRow = summary.Select("qStockCode = '" & stock & "'").Single()
         Assert.Equal("Sell", CStr(sold("TranType")))
         Assert.Equal(1500D, CDec(sold("OrderQty")))
         Assert.Equal(3750D, CDec(sold("GrossProceed")))
+        Assert.Equal({"1155/20000/190000", "3182/2000/4400", "6888/20000/82000"}, fund01)
     End Sub
 
     ' CASH > Capital Transaction: an injection's sales charge is its amount at the charge rate, and

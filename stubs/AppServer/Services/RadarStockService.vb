@@ -319,7 +319,8 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal arg0 As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable Implements IRadarStockService.GetFoEqtPositionMst_BrokerByStartFlag
-            Return ListRows(New DsProEqtFo.FoEqtPositionMst_BrokerDataTable)
+            ' The broker holdings flagged (or not) as the starting holdings entered by Initial.
+            Return ListRows(New DsProEqtFo.FoEqtPositionMst_BrokerDataTable, "StartFlag", arg0)
         End Function
 
         Public Function GetFoEqtPositionTrn_CTM_Broker_Date_Cycle(ByVal qCPCode As String, ByVal DtTradeDate As Date, ByVal LocalForeign As Integer) As DsProEqtFo.FoEqtPositionTrn_CTMDataTable Implements IRadarStockService.GetFoEqtPositionTrn_CTM_Broker_Date_Cycle
@@ -344,7 +345,7 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionTrnByqStkTrnID(ByVal qAllocationID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByqStkTrnID
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qStkTrnID", If(qAllocationID, ""))
         End Function
 
         Public Function GetFoEqtPositionTrnByStockCode(ByVal StockCode As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtPositionTrnByStockCode
@@ -370,7 +371,7 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtPositionTrnHstByqStkTrnID(ByVal qAllocationID As String) As DsProEqtFo.FoEqtPositionTrnHstDataTable Implements IRadarStockService.GetFoEqtPositionTrnHstByqStkTrnID
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnHstDataTable)
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnHstDataTable, "qStkTrnID", If(qAllocationID, ""))
         End Function
 
         Public Function GetFoEqtPriceAlertSdfByUser(ByVal U_ID As String) As DsProEqtFo.FoEqtPriceAlertSdfDataTable Implements IRadarStockService.GetFoEqtPriceAlertSdfByUser
@@ -585,11 +586,23 @@ Namespace Services
         End Function
 
         Public Function GetManualbyExDate(ByVal LstBoBizDate As Date) As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable Implements IRadarStockService.GetManualbyExDate
-            Return ListRows(New DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable)
+            ' The corporate events still to go ex: ex date on or after the date (the last business day).
+            Return ManualEvents(Function(r) Not IsDBNull(r("ExDate")) AndAlso CDate(r("ExDate")).Date >= LstBoBizDate.Date)
         End Function
 
         Public Function GetManualbyUploadDate(ByVal LstBoBizDate As Date) As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable Implements IRadarStockService.GetManualbyUploadDate
-            Return ListRows(New DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable)
+            ' The corporate events uploaded on the date.
+            Return ManualEvents(Function(r) InRange(r, "UploadDate", LstBoBizDate, LstBoBizDate))
+        End Function
+
+        ''' <summary>The stored manual corporate events the condition picks.</summary>
+        Private Shared Function ManualEvents(ByVal picked As Func(Of DataRow, Boolean)) As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable
+            Dim result As DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable = ListRows(New DsProEqtBo.BoEqtEvtDeclareManualTrnDataTable)
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Not picked(row) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetMarginByDateStockNCat(ByVal DateValue As Date, ByVal StockCode As String, ByVal Category As String, ByVal Currency As String) As dsSDFEquity.aaAAASecurityMarginCatSdfDataTable Implements IRadarStockService.GetMarginByDateStockNCat
@@ -597,8 +610,52 @@ Namespace Services
         End Function
 
         Public Function GetMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date, ByVal ProductType As String, ByVal IndexBenchmark As String) As DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable Implements IRadarStockService.GetMstFundView
-            ' The stored holding rows of the view that are of the group's funds, in the product.
-            Return GroupRows(New DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable, FundGrpCode, "qProductType", KeyOrAll(ProductType))
+            ' The group's positions in the product on the date (each position's last row on or before it), one row
+            ' a stock held: units, cost (CostSC; CostFC at the group's average cost, as GetAvgCostFCEQT_ByDateFundGrpStock
+            ' costs the pending sells), the price of the latest valuation (the stock's last price where it holds
+            ' none), market value at the rate of the stock's currency to each fund's (1 where none is stored), the
+            ' gain, and the stock's name, currency, asset class and sectors as the security master holds them. No
+            ' index weight is stored: Weight 0.
+            Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
+            Dim result As New DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewDataTable
+            Dim field = Function(h As DataRow, c As String) If(h.Table.Columns.Contains(c), Num(h(c)), 0)
+            For Each stock In HoldingsOn(BoBizDate, "qProductType", KeyOrAll(ProductType)).Where(Function(h) OfFunds(h, funds)).GroupBy(Function(h) Text(h("qStockCode"))).OrderBy(Function(g) g.Key)
+                Dim units As Double = stock.Sum(Function(h) Num(h("UnitFaceValue")))
+                If units = 0 Then Continue For
+                Dim price As Double = field(stock.OrderBy(Function(h) CDate(ToType(h("HistoryDate"), GetType(Date)))).Last(), "PriceCurr")
+                If price = 0 Then price = CDbl(GetSingleStockPriceSingleFund(stock.Key, ""))
+                Dim stockCurrency As String = Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", stock.Key)
+                Dim rate = Function(h As DataRow) CDbl(ExchangeRate(stockCurrency, Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", Text(h("qFundCode"))), BoBizDate))
+                Dim value As Double = Math.Round(stock.Sum(Function(h) Num(h("UnitFaceValue")) * price * If(rate(h) = 0, 1, rate(h))), 2)
+                Dim avgCost As Double = GetAvgCostFCEQT_ByDateFundGrpStock(BoBizDate, FundGrpCode, stock.Key)
+                Dim costSC As Double = stock.Sum(Function(h) field(h, "CostSC"))
+                Dim sector As String = Desc("qKLSESector", "aaAAASecuritySdf", "qStockCode", stock.Key)
+                Dim row As DsProEqtFo.pBoAAAPositionMstHstSelectByFundViewRow = result.NewpBoAAAPositionMstHstSelectByFundViewRow()
+                row.qStockCode = stock.Key
+                row("qProductType") = ProductType
+                row.StockName = Desc("StockName", "aaAAASecuritySdf", "qStockCode", stock.Key)
+                row.StockCurrency = stockCurrency
+                row.qAssetClass = Desc("qAssetClass", "aaAAASecuritySdf", "qStockCode", stock.Key)
+                row.qKLSESector = sector
+                row.qIntSector = Desc("qIntSector", "aaAAASecuritySdf", "qStockCode", stock.Key)
+                row.SectorName = Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", sector)
+                row.UnitFaceValue = CDec(units)
+                row.FreezeUnit = CDec(stock.Sum(Function(h) field(h, "FreezeUnit")))
+                row.Price = CDec(price)
+                row("RefPrice") = price
+                row.AvgCost = avgCost
+                row.AvgCostSC = costSC / units
+                row.CostFC = CDec(Math.Round(units * avgCost, 2))
+                row.CostSC = CDec(costSC)
+                row.MarketValueFC = value
+                row.UnGnL = CDec(value) - row.CostFC
+                row.AccruedInterest = 0
+                row.Weight = 0
+                row.TTrade = 0
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetMstStockView(ByVal StockCode As String, ByVal GetBoBizDate As Date) As DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable Implements IRadarStockService.GetMstStockView

@@ -296,11 +296,24 @@ Namespace Services
         End Function
 
         Public Function GetCounterPartyByCTM_Cycle_HistoryDate(ByVal LocalForeign As Integer, ByVal DtTradeDate As Date) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM_Cycle_HistoryDate
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "CommunicationMethod", "CTM")
+            Return CTMBrokersOfDay(LocalForeign, DtTradeDate)
         End Function
 
         Public Function GetCounterPartyByCTM_Cycle_TradeDate(ByVal LocalForeign As Integer, ByVal DtTradeDate As Date) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCTM_Cycle_TradeDate
-            Return Filtered(New dsSDFCP.aaAAACounterPartySdfDataTable, "CommunicationMethod", "CTM")
+            Return CTMBrokersOfDay(LocalForeign, DtTradeDate)
+        End Function
+
+        ''' <summary>
+        ''' The CTM brokers (communication method CTM) with trades of the day: the equity trades dealt with
+        ''' them that day (FoEqtPositionTrn by counterparty; the store keeps past days' trades beside the
+        ''' current day's, so the history and the current day read the same rows), or the allocations CTM
+        ''' sent of that day and cycle (CTMPositionTrn and FoCTMPositionTrn by the broker's BIC).
+        ''' </summary>
+        Private Shared Function CTMBrokersOfDay(ByVal cycle As Integer, ByVal tradeDate As Date) As dsSDFCP.aaAAACounterPartySdfDataTable
+            Dim ofDay = Function(row As DataRow) InRange(row, "TradeDate", tradeDate, tradeDate)
+            Dim traded As New HashSet(Of String)(Store.Table("FoEqtPositionTrn").Select().Where(ofDay).Select(Function(t) If(Text(t("qCPCode")), "").Trim()), StringComparer.OrdinalIgnoreCase)
+            Dim sent As New HashSet(Of String)({"CTMPositionTrn", "FoCTMPositionTrn"}.SelectMany(Function(name) Store.Table(name).Select().Where(Function(a) ofDay(a) AndAlso Same(a("Cycle"), cycle))).Select(Function(a) If(Text(a("BrokerBIC")), "").Trim()), StringComparer.OrdinalIgnoreCase)
+            Return RowsWhere(New dsSDFCP.aaAAACounterPartySdfDataTable, Function(r) Same(r("CommunicationMethod"), "CTM") AndAlso (traded.Contains(If(Text(r("qCPCode")), "").Trim()) OrElse sent.Contains(If(Text(r("BICCode")), "").Trim())))
         End Function
 
         ''' <summary>The counterparties whose holdings are matched by file (communication method PHM).</summary>

@@ -71,7 +71,9 @@ Namespace Services
         End Function
 
         Public Function GetSectorDetailsbySectorList(ByVal SectorList As String) As dsSDFCommon.aaAAASectorKLSESdfDataTable Implements ISDFCommonService.GetSectorDetailsbySectorList
-            Return Filtered(New dsSDFCommon.aaAAASectorKLSESdfDataTable)
+            ' The sectors named in the list ("FINANCE,UTILITIES").
+            Dim codes As String() = If(SectorList, "").Split(","c).Select(Function(c) c.Trim().Trim("'"c)).ToArray()
+            Return RowsWhere(New dsSDFCommon.aaAAASectorKLSESdfDataTable, Function(r) codes.Contains(If(Text(r("qKLSESector")), "").Trim(), StringComparer.OrdinalIgnoreCase))
         End Function
 
         Public Sub UpdateCompany(ByVal DTCompany As dsSDFCommon.aaAAACompanySdfDataTable) Implements ISDFCommonService.UpdateCompany

@@ -35,7 +35,7 @@ Namespace Services
         End Function
 
         Public Function GetEQTBrokerByFCode(ByVal SourceFundCode As String) As dsSDFEquity.FoEqtBrokerPdfDataTable Implements ISDFEquityService.GetEQTBrokerByFCode
-            Return Filtered(New dsSDFEquity.FoEqtBrokerPdfDataTable)
+            Return Filtered(New dsSDFEquity.FoEqtBrokerPdfDataTable, "qFundCode", If(SourceFundCode, ""))
         End Function
 
         Public Function GetEqtSecurityByStockCode(ByVal StockCode As String) As dsSDFEquity.aaEqtSecurityPdfDataTable Implements ISDFEquityService.GetEqtSecurityByStockCode

@@ -125,10 +125,10 @@ Namespace Services
         End Sub
 
         Public Function GetBoAAAPositionTrn_SBL_Outstanding(ByVal GetBoBizDate As Date, ByVal SecCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetBoAAAPositionTrn_SBL_Outstanding
-            ' The lending and borrowing parcels: the transactions that carry a parcel ID, less those reversed.
+            ' The lending and borrowing parcels: the lending (ZO) and borrowing (ZI) transactions that carry a parcel ID, less those reversed.
             Dim result As DsProGenBo.BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qStockCode", KeyOrAll(SecCode), "qFundCode", KeyOrAll(FundCode))
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
-                If Not result.Columns.Contains("ParcelID") OrElse String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) Then row.Delete() : Continue For
+                If Not result.Columns.Contains("ParcelID") OrElse String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) OrElse Not {"ZO", "ZI"}.Contains(If(Text(row("qTrnCode")), "").Trim().ToUpper()) Then row.Delete() : Continue For
                 If result.Columns.Contains("ReversalFlag") AndAlso {"1", "true"}.Contains(If(Text(row("ReversalFlag")), "").Trim().ToLower()) Then row.Delete()
             Next
             result.AcceptChanges()
@@ -296,7 +296,8 @@ Namespace Services
         End Function
 
         Public Function GetTotalSBLUnitByFundByStock(ByVal FundCode As String, ByVal StockCode As String) As Decimal Implements ITransactionService.GetTotalSBLUnitByFundByStock
-            Return 0
+            ' The fund's SBL positions in the stock now (each on the latest date it is held), their units as stored (lent negative).
+            Return CDec(LatestHoldings("qFundCode", If(FundCode, ""), "qStockCode", If(StockCode, ""), "qProductType", "SBL").Sum(Function(r) Num(r("UnitFaceValue"))))
         End Function
 
         Public Function GetTradingLostByID(ByVal TrdLossID As String) As DsProRskMo.FoAAATradingLostTrnDataTable Implements ITransactionService.GetTradingLostByID
@@ -363,8 +364,8 @@ Namespace Services
         End Function
 
         Public Function GetUnsettleSBLTrn(ByVal SettleDate As Date) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements ITransactionService.GetUnsettleSBLTrn
-            ' The SBL trades not settled (Unsettled).
-            Return RowsWhere(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, Function(r) Unsettled(r) AndAlso Matches(r, {"qProductType", "SBL"}))
+            ' The SBL trades not settled (Unsettled) that are due by the settlement date (pay date on or before it).
+            Return RowsWhere(New DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable, Function(r) Unsettled(r) AndAlso Matches(r, {"qProductType", "SBL"}) AndAlso InRange(r, "PayDate", Date.MinValue, SettleDate))
         End Function
 
         Public Function GetXenosSchedulerExceptionCount() As Double Implements ITransactionService.GetXenosSchedulerExceptionCount
