@@ -213,8 +213,8 @@ Public Class ScreensOfPiece4Tests
                                                 Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbFundGrpCode").SetMyValue("GRP01")
                                                 Assert.Equal("70,000,000.00", Find(Of LabelControl)(screen, "LblPortFolioValue").Text)
                                                 Dim grid As GridView = View(screen, "GridStock")
-                                                ' 95,000 of 1155 in 70,000,000
-                                                Assert.Equal(0.14, CDbl(grid.GetRowCellValue(FindRow(grid, "qStockCode", "1155"), "MVP")))
+                                                ' the group's 20,000 of 1155 at 9.50, 190,000 in 70,000,000
+                                                Assert.Equal(0.27, CDbl(grid.GetRowCellValue(FindRow(grid, "qStockCode", "1155"), "MVP")))
                                             End Sub)
         Assert.Empty(Messages)
     End Sub
