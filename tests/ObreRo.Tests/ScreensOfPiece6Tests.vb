@@ -660,10 +660,12 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(2, Messages.Count)
         Assert.Equal("Update Bond LCD NCD Done.", Messages.Last())
     End Sub
-    ' Loan > Transaction: a fund picked before the loan account is refused and cleared; a drawdown on
-    ' an account takes the account's currency, rate (its stored fractions: 5.25% plus 2.00%) and
-    ' interest type (2, Floating), pays out the principal and interest less the expenses, and Save
-    ' records it as a loan event of the account.
+    ' Loan > Transaction: the approved loan accounts are offered; a fund picked before the loan account
+    ' is refused and cleared; a drawdown on an account takes the account's currency, rate (its stored
+    ' fractions: 5.25% plus 2.00%) and interest type (2, Floating), pays out the principal and interest
+    ' less the expenses, and Save records it as a loan event of the account. Edit lists the account's
+    ' drawdowns of the trade date alone, with the account, and the one chosen is loaded again; the
+    ' account's holding lists no other product's position.
     <Fact>
     Public Sub LoanDrawdownIsSaved()
         SignIn()
@@ -673,10 +675,20 @@ Public Class ScreensOfPiece6Tests
         Dim currency As String = Nothing, intType As String = Nothing, spread As String = Nothing
         Dim rate As Decimal
         Dim netProceed As Decimal
+        Dim offered As List(Of String) = Nothing, listedEvents As List(Of String) = Nothing, listedAccounts As List(Of String) = Nothing
+        Dim holdingsListed As Integer = -1, accountLoaded As String = Nothing, principalLoaded As Decimal
+        Dim clickLink = Sub(caption As String)
+                            Dim link As LinkLabel = UiDriver.AllControls(uc).OfType(Of LinkLabel)().First(Function(l) l.Text = caption)
+                            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                        End Sub
         OpenTab(uc, "Loan Transaction", Sub()
                                             uc.cmbFundCode.SetMyValue("FUND01")
                                             fundAfterRefusal = CStr(uc.cmbFundCode.EditValue)
-                                            uc.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                            ' the account typed in part is looked up
+                                            uc.cmbLoanAccCode.Controls.OfType(Of ComboBox)().First().Text = "L"
+                                            GetType(LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.cmbLoanAccCode, Nothing)
+                                            offered = CType(uc.cmbLoanAccCode.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qLoanAccCode"))).ToList()
+                                            uc.cmbLoanAccCode.EditValue = "LOANAC02"
                                             currency = uc.txtCurrCode.Text
                                             intType = uc.lblIntTypeDesc.Text
                                             rate = uc.calcIntRate.Value
@@ -690,7 +702,28 @@ Public Class ScreensOfPiece6Tests
                                             uc.mmRemarks.Text = remark
                                             uc.btnSave.PerformClick()
                                             Assert.Equal(0D, uc.calcPrincipalAmt.Value)
+                                            WhenShown(Of FormRLTransactionList)(Sub(f)
+                                                                                    f.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                                                                    f.cmbTranCode.SetMyValue("LD")
+                                                                                    f.dtpTradeDate.EditValue = New Date(2026, 11, 2)
+                                                                                    f.btnList.PerformClick()
+                                                                                    listedEvents = ListedIn(f.gcLoanTran, "qEventTrxID")
+                                                                                    listedAccounts = ListedIn(f.gcLoanTran, "ContractNote")
+                                                                                    f.gvLoanTran.FocusedRowHandle = 0
+                                                                                    f.btnSelect.PerformClick()
+                                                                                End Sub)
+                                            clickLink("Edit")
+                                            accountLoaded = CStr(uc.cmbLoanAccCode.EditValue)
+                                            principalLoaded = uc.calcPrincipalAmt.Value
+                                            clickLink("Payment Installment")
+                                            WhenShown(Of FormRLLoanHolding)(Sub(f)
+                                                                                f.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                                                                f.btnList.PerformClick()
+                                                                                holdingsListed = CType(f.gcLoan.DataSource, DataTable).Rows.Count
+                                                                            End Sub)
+                                            uc.btnHolding.PerformClick()
                                         End Sub)
+        Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LOANAC01", "LOANAC02", "LN2026003"})
         Assert.Equal("", fundAfterRefusal)
         Assert.Equal("USD", currency)
         Assert.Equal("Floating", intType)
@@ -704,6 +737,11 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(New Date(2026, 11, 2), CDate(saved("AccDate")))
         Assert.Equal(1000000D, CDec(saved("UnitFaceValue")))
         Assert.Equal(-1004800D, CDec(saved("SCNetProceed")))
+        Assert.Equal({CStr(saved("qEventTrxID"))}, listedEvents.ToArray())
+        Assert.Equal({"LOANAC02"}, listedAccounts.ToArray())
+        Assert.Equal("LOANAC02", accountLoaded)
+        Assert.Equal(1000000D, principalLoaded)
+        Assert.Equal(0, holdingsListed)
         Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!"}, Messages.ToArray())
     End Sub
     ' Loan > Approval: List shows the applications pending or rejected applied for within the dates,

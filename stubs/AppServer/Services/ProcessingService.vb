@@ -257,7 +257,7 @@ Namespace Services
             ' A loan event is a position transaction of the loan account (ContractNote): a new one gets an
             ' id of its own, one loaded again (EventID) is replaced; premium and expenses are stored negated.
             Upsert("BoAAAPositionTrn", 1, "qEventTrxID", If(String.IsNullOrEmpty(EventID), NextNo("LON"), EventID), "qMasterID", MasterID, "qTrnCode", TrnCode, "ContractNote", LoanAccCode, "qFundCode", FundCode, "TradeDate", TradeDate, "AccDate", AccDate, "PayDate", SettleDate,
-                   "UnitFaceValue", PrincipalAmt, "TranPrice", IntRate, "TranIncome", InterestAmt, "TranYTM", PenaltyRate, "TranPreAcq", -PenaltyAmt, "TranExpenses", -Expenses, "SCNetProceed", SCNetProceed, "ExchgRateSF", ExRate, "LCD", LPD, "NCD", LDExpiryDate, "qParcelID", ParcelID, "Remarks", Remarks)
+                   "UnitFaceValue", PrincipalAmt, "TranPrice", IntRate, "TranIncome", InterestAmt, "TranYTM", PenaltyRate, "TranPreAcq", -PenaltyAmt, "TranExpenses", -Expenses, "SCNetProceed", SCNetProceed, "ExchgRateSF", ExRate, "LCD", LPD, "NCD", LDExpiryDate, "ParcelID", ParcelID, "Remarks", Remarks)
         End Sub
 
         Public Sub MMBatchUplift(ByVal DTCashMstHst As DataTable, ByVal UpliftDate As Date, ByVal Interest As String, ByVal Remarks As String) Implements IProcessingService.MMBatchUplift

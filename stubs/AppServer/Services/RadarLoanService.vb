@@ -52,11 +52,23 @@ Namespace Services
         End Function
 
         Public Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal arg1 As String) As DataTable Implements IRadarLoanService.GetCurLoanHolding
-            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+            Return LoanHoldings(LoanAccCode, arg1, Nothing)
         End Function
 
         Public Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal arg1 As String, ByVal MaturityDate As Date) As DataTable Implements IRadarLoanService.GetCurLoanHoldingForLoanMaturity
-            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+            Return LoanHoldings(LoanAccCode, arg1, MaturityDate)
+        End Function
+
+        ''' <summary>The loan (LON) positions of the account and fund asked ("%%" any), each as it stands now
+        ''' (its latest row), and where a date is given those maturing on or before it.</summary>
+        Private Shared Function LoanHoldings(ByVal LoanAccCode As String, ByVal FundCode As String, ByVal maturesBy As Date?) As DataTable
+            Dim result As DataTable = Filtered(Table("BoAAAPositionMstHst").Clone(), "qProductType", "LON", "qLoanAccCode", LoanAccCode, "qFundCode", FundCode)
+            Dim current As DataRow() = LatestHoldings("qProductType", "LON")
+            For Each row As DataRow In result.Rows.Cast(Of DataRow)().ToList()
+                If Not current.Any(Function(c) Same(c("qMasterID"), row("qMasterID")) AndAlso Same(c("HistoryDate"), row("HistoryDate"))) OrElse
+                   (maturesBy.HasValue AndAlso Not InRange(row, "MaturityDate", Date.MinValue, maturesBy.Value)) Then result.Rows.Remove(row)
+            Next
+            Return result
         End Function
 
         ''' <summary>The text of a frequency code (D, W, M, Q, SA, A, N) as Loan Approval's frequency lists show
@@ -114,7 +126,9 @@ Namespace Services
         End Function
 
         Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
-            Return Filtered(Table("BoAAAPositionTrn").Clone())
+            ' The loan events of the account (LoanEVT keeps it in ContractNote) and fund asked ("%%" any) of
+            ' that transaction code traded on that date.
+            Return FilteredBetween(Table("BoAAAPositionTrn").Clone(), "TradeDate", TradeDate, TradeDate, "ContractNote", LoanAccCode, "qFundCode", arg2, "qTrnCode", TranCode)
         End Function
 
         ''' <summary>The text of a payment structure code (the place in Loan Approval's payment structure list:
