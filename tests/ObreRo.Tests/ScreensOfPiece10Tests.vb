@@ -54,13 +54,25 @@ Public Class ScreensOfPiece10Tests
     End Sub
 
     ' PORTFOLIO > Setting > Daily Cycle Setting > Cycle Sequence: a cycle picked from its list shows its
-    ' dates and sequence; the sequence option, current curStep and end-of-day lock changed are saved.
+    ' dates and sequence (Cycle 1, which stores no dates, those of its business date); the sequence
+    ' option, current curStep and end-of-day lock changed are saved.
     <Fact>
     Public Sub CycleSequenceShowsAndSavesACycle()
         SignIn()
         Dim frm As New FormCycleSequence
+        Dim bizDate, lstBizDate As Date, sequence As String = Nothing, messagesOnFirst As String() = Nothing
         OpenDialog(frm, Sub()
                             Dim cycle As LookUpEdit = Find(Of LookUpEdit)(frm, "CmbCycle")
+                            cycle.Focus()
+                            PressEllipsis(cycle)
+                            cycle.EditValue = "Cycle 1"
+                            cycle.ClosePopup()
+                            Find(Of ComboBoxEdit)(frm, "cboSequence").Focus()
+                            Application.DoEvents()
+                            bizDate = Find(Of DateEdit)(frm, "dtpBizDate").DateTime
+                            lstBizDate = Find(Of DateEdit)(frm, "dtpLstBizDate").DateTime
+                            sequence = Find(Of ComboBoxEdit)(frm, "cboSequence").Text
+                            messagesOnFirst = Messages.ToArray()
                             cycle.Focus()
                             PressEllipsis(cycle)
                             cycle.EditValue = "Cycle 6"
@@ -79,6 +91,10 @@ Public Class ScreensOfPiece10Tests
                             AnswerYes(2)
                             Press(frm, "btnSave")
                         End Sub)
+        Assert.Empty(messagesOnFirst)
+        Assert.Equal(AppServer.Calendar.BizDate(0, 0), bizDate)
+        Assert.Equal(AppServer.Calendar.BizDate(0, -1), lstBizDate)
+        Assert.Equal("Sequence 1", sequence)
         Dim saved As DataRow = StoreRow("_aaAAACycleSdf", "qCycle", "5")
         Assert.Equal("Sequence 2", CStr(saved("OptSeq")))
         Assert.Equal("3", Convert.ToString(saved("CurSeq")))

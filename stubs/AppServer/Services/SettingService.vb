@@ -167,7 +167,17 @@ Namespace Services
         End Sub
 
         Public Function GetCycleDetails(ByVal qCycle As Integer) As dsClSetting._aaAAACycleSdfDataTable Implements ISettingService.GetCycleDetails
-            Return Rows(New dsClSetting._aaAAACycleSdfDataTable, "qCycle", qCycle)
+            ' The cycle's row; business dates it does not store are those the cycle has (GetBoBizDate): its
+            ' business date, and the working day before it and the one before that.
+            Dim result = Rows(New dsClSetting._aaAAACycleSdfDataTable, "qCycle", qCycle)
+            Dim dates As String() = {"BoBizDate", "BoLstBizDate", "BoLstLstBizDate"}
+            For Each row As DataRow In result.Rows
+                For i As Integer = 0 To dates.Length - 1
+                    If IsDBNull(row(dates(i))) Then row(dates(i)) = Calendar.BizDate(qCycle, -i)
+                Next
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal p7 As Integer = 0, Optional ByVal p8 As Boolean = False) Implements ISettingService.UpdateCycleSequence
