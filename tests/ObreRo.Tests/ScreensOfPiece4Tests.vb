@@ -556,13 +556,19 @@ Public Class ScreensOfPiece4Tests
         Assert.Empty(Messages)
     End Sub
 
+    ' The bond list ("List All") offers the bonds alone; a bond picked shows its funds' holdings.
     <Fact>
     Public Sub BondStockViewSumsTheFundsHoldingsAndOpenPositionsOfABond()
         SignIn()
         Dim screen As New UcRPStockView
         screen.Set_ProductType("BND")
+        Dim offered As List(Of String) = Nothing
         OpenTab(screen, "Bond-Stock View", Sub()
-                                               Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("GII2031")
+                                               Dim stock = Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode")
+                                               stock.PerformClick(stock.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph))
+                                               stock.ClosePopup()
+                                               offered = CType(stock.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qStockCode"))).ToList()
+                                               stock.SetMyValue("GII2031")
                                                Dim grid As GridView = View(screen, "GridFund")
                                                Assert.Equal(2, grid.RowCount)
                                                Assert.Equal("1,500,000.00", Find(Of LabelControl)(screen, "LblUnits").Text)
@@ -576,6 +582,9 @@ Public Class ScreensOfPiece4Tests
                                                Assert.Equal(0.0, CDbl(grid.GetRowCellValue(position, "UnGnLP")))
                                                Assert.Equal(1200.5D, CDec(grid.GetRowCellValue(position, "AccruedInterest")))
                                            End Sub)
+        Assert.Contains("GII2031", offered)
+        Assert.Contains("MGS2030", offered)
+        Assert.DoesNotContain("1155", offered)
         Assert.Empty(Messages)
     End Sub
 

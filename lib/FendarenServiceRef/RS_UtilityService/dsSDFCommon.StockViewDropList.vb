@@ -6,7 +6,7 @@ Namespace RS_UtilityService
             Inherits FendarenDataTable(Of StockViewDropListRow)
 
             Public Sub New()
-                MyBase.New("StockViewDropList")
+                MyBase.New("StockViewDropList", "qStockCode", GetType(String), "StockName", GetType(String))
             End Sub
 
             Public Function NewStockViewDropListRow() As StockViewDropListRow

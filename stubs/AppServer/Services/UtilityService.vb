@@ -159,19 +159,23 @@ Namespace Services
         End Function
 
         Public Function GetCloseCycle(ByVal qFundCode As String, ByVal qStockCode As String) As Integer Implements IUtilityService.GetCloseCycle
-            Return 0
+            ' A holding closes in the later of its fund's cycle and its stock's.
+            Return Math.Max(GetFundCycle(qFundCode), GetStockCycle(qStockCode))
         End Function
 
         Public Function GetFundCycle(ByVal qFundCode As String) As Integer Implements IUtilityService.GetFundCycle
-            Return 0
+            ' The fund's FundCycle (the first cycle, 0, where it stores none).
+            Return CInt(Val(If(Find("FundCycle", "aaAAAFundSdf", "qFundCode", qFundCode), "")))
         End Function
 
         Public Function GetStockCycle(ByVal qStockCode As String) As Integer Implements IUtilityService.GetStockCycle
-            Return 0
+            ' The stock's StockCycle (the first cycle, 0, where it stores none).
+            Return CInt(Val(If(Find("StockCycle", "aaAAASecuritySdf", "qStockCode", qStockCode), "")))
         End Function
 
         Public Function GetCashCycle(ByVal qFundCode As String, Optional ByVal qStockCode As String = "") As Integer Implements IUtilityService.GetCashCycle
-            Return 0
+            ' The cash of a fund (in a cash stock, where one is given) moves in the cycle its holding closes in.
+            Return GetCloseCycle(qFundCode, qStockCode)
         End Function
 
         Public Function GetNoOfSettleDays(ByVal qExchgCode As String, ByVal qStockCode As String) As Integer Implements IUtilityService.GetNoOfSettleDays
@@ -214,6 +218,8 @@ Namespace Services
         End Function
 
         Public Function GetTaxFixAmtByTaxCodeNDate(ByVal taxCode As String, ByVal taxDate As Date, ByVal qCountryID As String, ByVal qFundCode As String, ByVal qStockCode As String, Optional ByVal trnCode As String = "") As Decimal Implements IUtilityService.GetTaxFixAmtByTaxCodeNDate
+            ' Plain stand-in: a tax code's fixed amount is a rule only the server holds (the store keeps tax
+            ' rates, aaAAAVATRateSdf, and no fixed amount); none is answered.
             Return 0D
         End Function
 
@@ -252,7 +258,8 @@ Namespace Services
         End Function
 
         Public Function StockViewDropdownList(ByVal m_sProductType As String, ByVal strKeyLike As String, ByVal GetBoBizDate As Date) As dsSDFCommon.StockViewDropListDataTable Implements IUtilityService.StockViewDropdownList
-            Return Rows(New dsSDFCommon.StockViewDropListDataTable)
+            ' The securities of the product type whose code matches the pattern typed ("%%" any).
+            Return FilteredFrom("aaAAASecuritySdf", New dsSDFCommon.StockViewDropListDataTable, "qProductType", m_sProductType, "qStockCode", strKeyLike)
         End Function
 
     End Class
