@@ -120,23 +120,25 @@ Public Class Jobs52CTests
     End Sub
 
     ' The home tab, for the company whose transactions come from Xenos (NM): the exceptions button
-    ' counts the imported transactions in error, as Xenos Exception lists them (3 in the sample data).
+    ' counts the import exceptions, as the import exception list lists them, and the imported
+    ' transactions in error, as Xenos Exception lists them (3 in the sample data).
     <Fact>
     Public Sub HomeTabCountsTheXenosTransactionsInError()
         SignIn()
         Dim company As String = ObreRo.MdlGlobalVariable.g_CurrentCompanyID
         Dim home As New ObreRo.UcRPMain
-        Dim shown As String
+        Dim shown As String, importExceptions As Integer
         ObreRo.MdlGlobalVariable.g_CurrentCompanyID = "NM"
         Try
             Dim handle As IntPtr = home.Handle
             home.SetValue()
             shown = Find(Of Control)(home, "BtnXenosException").Text
+            importExceptions = AppServer.Store.Table("aaAAAAuditLog").Rows.Count
         Finally
             ObreRo.MdlGlobalVariable.g_CurrentCompanyID = company
             home.Dispose()
         End Try
-        Assert.Equal(AppServer.Store.Table("FoAAATransactionTrn").Rows.Count & " - Data Exception(s)", shown)
+        Assert.Equal(importExceptions & " - Import Exception(s) | " & AppServer.Store.Table("FoAAATransactionTrn").Rows.Count & " - Data Exception(s)", shown)
     End Sub
 
     ' EQUITY > Order Fund View: the stored orders of the group's funds are listed beside its holdings as

@@ -463,17 +463,20 @@ Public Class ScreensOfPiece7Tests
 
     ' PORTFOLIO > Reasonable Check: the company settings choose the checks; those switched off hide
     ' their tabs, those on list the server's results when the window shows; Generate reads the
-    ' valuation check again for the cycle picked and says it is done; a fund double-clicked lists its
-    ' holdings of that date and cycle valued incompletely, each with the check it failed.
+    ' valuation check again for the cycle picked and the transaction checks of the value date, and says
+    ' it is done; a fund double-clicked lists its holdings of that date and cycle valued incompletely,
+    ' each with the check it failed.
     <Fact>
     Public Sub ReasonableCheckListsTheChecksSwitchedOnForTheCyclePicked()
         SignIn()
-        Dim settings As New Dictionary(Of String, String) From {{"EODCheckNAV", "True"}, {"EODCheckValuation", "True"}, {"EODCheckHolding", "False"}, {"EODCheckTran", "False"}, {"EODCheckCorpEvt", "False"}}
+        Dim settings As New Dictionary(Of String, String) From {{"EODCheckNAV", "True"}, {"EODCheckValuation", "True"}, {"EODCheckHolding", "False"}, {"EODCheckTran", "True"}, {"EODCheckCorpEvt", "False"}}
         For Each s In settings
             StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = s.Value
         Next
         Dim navFunds As List(Of String) = Nothing, firstCycle As List(Of String) = Nothing, secondCycle As List(Of String) = Nothing
-        Dim hidden As Boolean() = Nothing, incomplete As DataTable = Nothing
+        Dim hidden As Boolean() = Nothing, incomplete As DataTable = Nothing, tranChecks As List(Of String) = Nothing
+        AppServer.Store.Insert("sp_GetTranMVCheck", "qEventTrxID", "TMV61D01", "TradeDate", New Date(2026, 3, 16))
+        AppServer.Store.Insert("sp_GetTranMVCheck", "qEventTrxID", "TMV61D02", "TradeDate", New Date(2026, 3, 2))
         Try
             Dim frmC As New ObreRo.FormCheckTran(0)
             OpenDialog(frmC, Sub()
@@ -486,6 +489,7 @@ Public Class ScreensOfPiece7Tests
                                  frmC.DateEditValDate.DateTime = New Date(2026, 3, 16)
                                  Press(frmC, "BtnGenerate")
                                  secondCycle = ListedIn(valuation, "qFundCode")
+                                 tranChecks = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridControl1"), "qEventTrxID")
                                  WhenShown(Of ObreRo.FormIncompleteValListting)(Sub(f)
                                                                                      Application.DoEvents()
                                                                                      incomplete = CType(f.gcValChk.DataSource, DataTable)
@@ -503,9 +507,12 @@ Public Class ScreensOfPiece7Tests
             For Each s In settings
                 StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = ""
             Next
+            AppServer.Store.Delete("sp_GetTranMVCheck", "qEventTrxID", "TMV61D01")
+            AppServer.Store.Delete("sp_GetTranMVCheck", "qEventTrxID", "TMV61D02")
         End Try
-        Assert.Equal({False, False, True, True, True}, hidden)
+        Assert.Equal({False, False, True, False, True}, hidden)
         Assert.Equal({"FUND01", "FUND02"}, navFunds)
+        Assert.Equal({"TMV61D01"}, tranChecks)
         Assert.Equal({"FUND01"}, firstCycle)
         Assert.Equal({"FUND02"}, secondCycle)
         Assert.Equal({"PMH90000001", "PMH90000002"}, incomplete.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qMasterID"))).OrderBy(Function(m) m).ToArray())

@@ -17,7 +17,9 @@ Namespace Services
         End Function
 
         Public Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal arg2 As String) As DsProGenUp.sp_BoNAVCheckDataTable Implements ISDFSODEODService.CheckNAV
-            Return Filtered(New DsProGenUp.sp_BoNAVCheckDataTable)
+            ' Plain stand-in for the dates: checking the funds' NAVs of the two dates against each other is the
+            ' server's own processing; the stored check rows of the funds asked ("%%" any) are answered.
+            Return Filtered(New DsProGenUp.sp_BoNAVCheckDataTable, "qFundCode", arg2)
         End Function
 
         Public Function CheckPendingSettlement(ByVal PayDate As Date, ByVal g_CurrentCompanyID As String) As DsProGenBo.sp_CheckPendingSettlementDataTable Implements ISDFSODEODService.CheckPendingSettlement
@@ -25,7 +27,8 @@ Namespace Services
         End Function
 
         Public Function CheckTranMV(ByVal DateEditValDate As Date) As DsProRskMo.sp_GetTranMVCheckDataTable Implements ISDFSODEODService.CheckTranMV
-            Return Filtered(New DsProRskMo.sp_GetTranMVCheckDataTable)
+            ' The stored checks of the transactions traded on the value date.
+            Return Filtered(New DsProRskMo.sp_GetTranMVCheckDataTable, "TradeDate", DateEditValDate.Date)
         End Function
 
         Public Function CycleSODCheck(ByVal Cycle As Integer, ByVal IsEOD As Boolean, ByRef ErrMsg As String) As Boolean Implements ISDFSODEODService.CycleSODCheck
@@ -38,7 +41,7 @@ Namespace Services
         End Function
 
         Public Function GetAllPriceUploadList(ByVal Cycle As Integer) As DataTable Implements ISDFSODEODService.GetAllPriceUploadList
-            Return Filtered(Table("aaAAAPriceUploadSdf").Clone())
+            Return Filtered(Table("aaAAAPriceUploadSdf").Clone(), "Cycle", Cycle)
         End Function
 
         Public Function GetAllScriptList() As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetAllScriptList
@@ -50,10 +53,14 @@ Namespace Services
         End Function
 
         Public Function GetCorpEvtcheck(ByVal DateEditValDate As Date) As DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable Implements ISDFSODEODService.GetCorpEvtcheck
+            ' Plain stand-in: checking the corporate events of the date against the securities exercised is the
+            ' server's own processing (its rows name no date); the stored check rows are answered.
             Return Filtered(New DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable)
         End Function
 
         Public Function GetCurrentSeqRootScriptIDByCycle(ByVal Cycle As Integer) As String Implements ISDFSODEODService.GetCurrentSeqRootScriptIDByCycle
+            ' Plain stand-in: whether a cycle stands in its start or its end of day is the server's own state (no
+            ' stored row holds it); start of day is answered.
             Return "SOD"
         End Function
 

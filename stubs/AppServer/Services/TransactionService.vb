@@ -368,7 +368,8 @@ Namespace Services
         End Function
 
         Public Function GetXenosSchedulerExceptionCount() As Double Implements ITransactionService.GetXenosSchedulerExceptionCount
-            Return 0
+            ' The import exceptions, as GetXenosSchedulerException lists them.
+            Return GetXenosSchedulerException().Rows.Count
         End Function
 
         Public Function ImportFromProgramInvestorTranUploadFile(ByVal dataTable As DataTable, ByVal StockCodeMarket As String, ByVal StockCodeUT As String, ByVal StockCodePM As String, ByVal StockCodePI As String, ByVal TradeDate As Date, ByVal SettleDatePI As Date, ByVal BuySell As String, ByVal PoolPrice As Double, ByVal PoolUnit As Double, ByVal PoolNP As Double, ByVal PoolSD As Double, ByVal PoolCF As Double, ByVal PoolBF As Double, ByVal PoolST As Double, ByVal PoolGP As Double, ByVal FundCodePool As String, ByVal Broker As String) As Boolean Implements ITransactionService.ImportFromProgramInvestorTranUploadFile
