@@ -120,7 +120,7 @@ Public Class Jobs52CTests
     End Sub
 
     ' The home tab, for the company whose transactions come from Xenos (NM): the exceptions button
-    ' counts the import exceptions, as the import exception list lists them, and the imported
+    ' counts the import exceptions (the Xenos import's audit rows: one logged here), as the import exception list lists them, and the imported
     ' transactions in error, as Xenos Exception lists them (3 in the sample data).
     <Fact>
     Public Sub HomeTabCountsTheXenosTransactionsInError()
@@ -129,15 +129,18 @@ Public Class Jobs52CTests
         Dim home As New ObreRo.UcRPMain
         Dim shown As String, importExceptions As Integer
         ObreRo.MdlGlobalVariable.g_CurrentCompanyID = "NM"
+        AppServer.Store.Insert("aaAAAAuditLog", "Module", "XENOS", "ActionType", "EXCEPTION", "TableName", "J52C", "ActionDate", Date.Now)
         Try
             Dim handle As IntPtr = home.Handle
             home.SetValue()
             shown = Find(Of Control)(home, "BtnXenosException").Text
-            importExceptions = AppServer.Store.Table("aaAAAAuditLog").Rows.Count
+            importExceptions = AppServer.Store.Table("aaAAAAuditLog").Select("Module = 'XENOS'").Length
         Finally
+            AppServer.Store.Delete("aaAAAAuditLog", "Module", "XENOS", "TableName", "J52C")
             ObreRo.MdlGlobalVariable.g_CurrentCompanyID = company
             home.Dispose()
         End Try
+        Assert.Equal(1, importExceptions)
         Assert.Equal(importExceptions & " - Import Exception(s) | " & AppServer.Store.Table("FoAAATransactionTrn").Rows.Count & " - Data Exception(s)", shown)
     End Sub
 

@@ -552,7 +552,8 @@ Namespace Services
         End Sub
 
         Public Function GetXenosSchedulerException() As dsSDFGeneral.aaAAAAuditLogDataTable Implements ITransactionService.GetXenosSchedulerException
-            Return ListRows(New dsSDFGeneral.aaAAAAuditLogDataTable)
+            ' The exceptions the scheduled Xenos import logged (audit rows of its module).
+            Return ListRows(New dsSDFGeneral.aaAAAAuditLogDataTable, "Module", "XENOS")
         End Function
 
         Public Function GetFoAAATransactionTrnByUploadFlagEXCBondUpload() As DataTable Implements ITransactionService.GetFoAAATransactionTrnByUploadFlagEXCBondUpload
