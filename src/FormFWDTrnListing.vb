@@ -17,7 +17,7 @@ Public Class FormFWDTrnListing
     Private Sub LoadGrid()
         Try
             Grid_Data.DataSource = Nothing
-            Grid_Data.DataSource = FendarenServices.UtilityService.GetLookUpData("qMasterID|ParcelID|qFundCode|qStockCode|qTrnCode|qCPCode|qEventTrxID|qEvtDeclareID|TradeDate|AccDate|PurchaseDate|MaturityDate|PayDate|UnitFaceValue|TranPrice|fRefPrice|fTranRefPrice|WSPrice|WSProfit|WSSettledValue|SCNetProceed|SettCurrency|ContractNote|ValCode|NCD|CrossTrade|MasterBuyID|vaHedgeTagKey|Remarks", "BoAAAPositionMstHst", Nothing, Nothing, Nothing, "qMasterID")
+            Grid_Data.DataSource = FendarenServices.UtilityService.GetLookUpData("qMasterID|ParcelID|qFundCode|qStockCode|qTrnCode|qCPCode|qEventTrxID|qEvtDeclareID|TradeDate|AccDate|PurchaseDate|MaturityDate|PayDate|UnitFaceValue|TranPrice|fRefPrice|fTranRefPrice|WSPrice|WSProfit|WSSettledValue|SCNetProceed|SettCurrency|ContractNote|ValCode|NCD|CrossTrade|MasterBuyID|vaHedgeTagKey|Remarks", "BoAAAPositionMstHst", Nothing, "qProductType = 'FWD'", Nothing, "qMasterID")
             GridView1.BestFitColumns()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

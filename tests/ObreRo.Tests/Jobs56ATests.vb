@@ -21,17 +21,31 @@ Public Class Jobs56ATests
                End Sub
     End Function
 
+    ' The deal listing lists the day's deals; the step records the codes of the holding's deals and picks
+    ' its deal of the code given.
+    Private Shared Function PickDeal(ByVal master As String, ByVal code As String, ByVal codes As List(Of String)) As Action(Of FormIRSTrnListing)
+        Return Sub(f)
+                   Press(f, "btnList")
+                   Dim deals As List(Of DataRow) = CType(f.gcIRSTrn.DataSource, DataTable).Rows.Cast(Of DataRow).ToList()
+                   Dim ours As List(Of DataRow) = deals.Where(Function(r) Convert.ToString(r("MasterBuyID")) = master).ToList()
+                   codes.Clear()
+                   codes.AddRange(ours.Select(Function(r) Convert.ToString(r("qTrnCode"))))
+                   f.gvIRSTrn.FocusedRowHandle = deals.IndexOf(ours.First(Function(r) Convert.ToString(r("qTrnCode")) = code))
+                   Press(f, "btnSelect")
+               End Sub
+    End Function
+
     ' PORTFOLIO > Forward Rate Agreement, Open: FUND01 pays 3.5% fixed on KLB for 7 months from month 3
     ' (a new code, FRA*MYR*B01*7M, created as it is saved); Fixing lists it from List Holding and fixes
     ' KLB at 4%, Close closes it (it leaves the holdings), and Edit > List Transaction lists the
-    ' holding's opening, fixing and close.
+    ' holding's opening, fixing and close: the fixing opens with the rate fixed, and so does the close.
     <Fact>
     Public Sub FraOpenedOnANewCodeIsHeldFixedClosedAndListed()
         SignIn()
         Dim uc As New UCRPFRADealEntry
         Dim units As Decimal = New Random().Next(100, 900) * 1000
         Dim atFixing As New List(Of DataRow), atClose As New List(Of DataRow), afterClose As New List(Of DataRow)
-        Dim master As String = Nothing, codes As List(Of String) = Nothing
+        Dim master As String = Nothing, codes As New List(Of String), fixingRate As Decimal, closeShown As String = Nothing
         OpenTab(uc, "FRA Deal Entry", Sub()
                                           uc.txtMonth.Text = "7"
                                           uc.cmbSettCurr.EditValue = "MYR"
@@ -57,31 +71,34 @@ Public Class Jobs56ATests
                                           WhenShown(PickHolding("FRA*MYR*B01*7M", -units, afterClose))
                                           Press(uc, "btnListHolding")
                                           uc.CmbTranMode.SelectedIndex = 3
-                                          WhenShown(Of FormIRSTrnListing)(Sub(f)
-                                                                              Press(f, "btnList")
-                                                                              Dim deals As DataTable = CType(f.gcIRSTrn.DataSource, DataTable)
-                                                                              codes = deals.Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("MasterBuyID")) = master).Select(Function(r) Convert.ToString(r("qTrnCode"))).ToList()
-                                                                          End Sub)
+                                          WhenShown(PickDeal(master, "II", codes))
                                           Press(uc, "btnListTrn")
+                                          fixingRate = uc.calcFloatRate.Value
+                                          WhenShown(PickDeal(master, "IC", New List(Of String)))
+                                          Press(uc, "btnListTrn")
+                                          closeShown = uc.LblInformation.Text
                                       End Sub)
         Assert.True(Messages.Count = 3 AndAlso Messages.All(Function(m) m = MainMdl.MYLanguage.Str_RecordsSaved), String.Join(" | ", Messages))
         Assert.Equal(0.035D, CDec(atFixing(0)("FixedRate")))
         Assert.Equal(0.04D, CDec(atClose(0)("PurchaseYTM")))
         Assert.Empty(afterClose)
         Assert.Equal(New String() {"IO", "II", "IC"}, codes.ToArray())
+        Assert.Equal(0.04D, fixingRate)
+        Assert.Equal(MainMdl.MYLanguage.Str_FRAEditAgreement & "(" & MainMdl.MYLanguage.Str_FRAClose & ")", closeShown)
     End Sub
 
     ' PORTFOLIO > Interest Rate Swap Deal Entry, Open: FUND01 pays 3.6% fixed against KLB (3.8% for the
     ' first 6 months) on IRS*MYR*B01*6M, a new code; Fixing lists it from List Holding and fixes KLB at 4%
-    ' for the next period; Edit/Reverse lists its opening and fixing, and the opening reversed takes the
-    ' holding off the holding list.
+    ' for the next period; Edit/Reverse lists its opening and fixing, the fixing opens with KLB at 4% and
+    ' the last period's 3.8%, Reverse with nothing ticked reverses nothing, and the opening reversed takes
+    ' the holding off the holding list.
     <Fact>
     Public Sub IrsOpenedIsHeldFixedAndItsOpeningReversedWithTheHolding()
         SignIn()
         Dim uc As New UCRPIRSDealEntry
         Dim units As Decimal = New Random().Next(100, 900) * 1000
         Dim atFixing As New List(Of DataRow), afterReversal As New List(Of DataRow)
-        Dim master As String = Nothing, codes As List(Of String) = Nothing
+        Dim master As String = Nothing, codes As New List(Of String), rates As Decimal() = Nothing
         OpenTab(uc, "IRS Deal Entry", Sub()
                                           uc.cmbSettCurr.EditValue = "MYR"
                                           uc.cmbFloatIndex.EditValue = "KLB"
@@ -100,11 +117,16 @@ Public Class Jobs56ATests
                                           uc.calcFloatRate.Value = 0.04D
                                           Press(uc, "btnSave")
                                           uc.cmbTranType.SelectedIndex = 3
+                                          WhenShown(PickDeal(master, "II", codes))
+                                          Press(uc, "btnListTrn")
+                                          rates = {uc.calcFloatRate.Value, uc.calcLCDFloatRate.Value}
                                           WhenShown(Of FormIRSTrnListing)(Sub(f)
+                                                                              Press(f, "btnList")
+                                                                              Press(f, "btnReverse")
+                                                                              ' a reversal of nothing leaves the list to be listed again
                                                                               Press(f, "btnList")
                                                                               Dim deals As DataTable = CType(f.gcIRSTrn.DataSource, DataTable)
                                                                               Dim ours As List(Of DataRow) = deals.Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("MasterBuyID")) = master).ToList()
-                                                                              codes = ours.Select(Function(r) Convert.ToString(r("qTrnCode"))).ToList()
                                                                               f.gvIRSTrn.SetRowCellValue(deals.Rows.IndexOf(ours.First(Function(r) Convert.ToString(r("qTrnCode")) = "IO")), "Select", True)
                                                                               Press(f, "btnReverse")
                                                                           End Sub)
@@ -115,7 +137,8 @@ Public Class Jobs56ATests
                                       End Sub)
         Assert.Equal(0.038D, CDec(atFixing(0)("PurchaseYTM")))
         Assert.Equal(New String() {"IO", "II"}, codes.ToArray())
-        Assert.Contains(String.Format(MainMdl.MYLanguage.Str_IRSReverseMsg, "IRS"), Messages)
+        Assert.Equal({0.04D, 0.038D}, rates)
+        Assert.Single(Messages.Where(Function(m) m = String.Format(MainMdl.MYLanguage.Str_IRSReverseMsg, "IRS")))
         Assert.Empty(afterReversal)
     End Sub
 

@@ -34,6 +34,8 @@ Public Class JoinedForwardScreensTests
                                                                                                 Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
                                                                                                 Dim ids = ListedIn(grid, "qMasterID")
                                                                                                 Assert.Contains("FWDMSTJ2", ids)
+                                                                                                ' the currency forwards alone
+                                                                                                Assert.All(ListedIn(grid, "qStockCode"), Sub(c) Assert.StartsWith("FWD*", c))
                                                                                                 Focus(grid, ids.IndexOf("FWDMSTJ1"))
                                                                                                 Press(dialog, "BtnOK")
                                                                                             End Sub)
@@ -52,6 +54,8 @@ Public Class JoinedForwardScreensTests
         OpenTab(myUc, "Currency Forward Deal Entry", Sub()
                                                          WhenShown(Of FormFWDTrnListing)(Sub(dialog)
                                                                                              Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                                                             ' the currency forwards alone
+                                                                                             Assert.All(ListedIn(grid, "qStockCode"), Sub(c) Assert.StartsWith("FWD*", c))
                                                                                              Focus(grid, ListedIn(grid, "qMasterID").IndexOf("FWDMSTJ2"))
                                                                                              Press(dialog, "BtnOK")
                                                                                          End Sub)

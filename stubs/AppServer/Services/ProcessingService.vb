@@ -444,9 +444,10 @@ Namespace Services
             ' deals under one deal ID (the one edited when TrnID names it), as the holding list, Fixing, Close, List
             ' Transaction and Reverse read them.
             ' A fixing (II) or close (IC) of swap holdings: each fund row is listed among the swap deals as an event of its
-            ' own; a fixing moves the holding on to the coupon period sent (the screen sends the next period as LCD and
-            ' NCD) at the float rate fixed, a close takes the units closed off the holding, which leaves once none are
-            ' left. Other deals' rows (a currency swap's) are kept as sent.
+            ' own, with the deal's terms as an opening's (the rate fixed as FloatRate, the last period's as TranYTM); a fixing
+            ' moves the holding on to the coupon period sent (the screen sends the next period as LCD and NCD) at the float
+            ' rate fixed, a close takes the units closed off the holding, which leaves once none are left. Other deals' rows
+            ' (a currency swap's) are kept as sent.
             Const holdings As String = "pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"
             If TrnCode = "IO" Then
                 Dim sent As Func(Of DataRow, String, Object) = Function(r, c) If(DTIRS.Columns.Contains(c), r(c), Nothing)
@@ -476,8 +477,9 @@ Namespace Services
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim masterID As String = Text(row("qMasterID"))
                 Insert("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", NextNo("IRST"), "MasterBuyID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
-                       "TradeDate", DealDate, "MaturityDate", MaturityDate, "LCD", LCD, "NCD", NCD, "FixedRate", FixedRate, "FloatRate", LCDFloatRate, "TranPrice", row("TranPrice"), "UnitFaceValue", row("UnitFaceValue"),
-                       "CummFV", row("CummFV"), "SCNetProceed", row("SCNetProceed"), "SettCurrency", SettCurr, "ReversalFlag", 0, "Remarks", Remarks)
+                       "qCPCode", CPCode, "TradeDate", DealDate, "ValueDate", ValueDate, "AccDate", AccDate, "PayDate", PayDate, "PurchaseDate", PurchaseDate, "MaturityDate", MaturityDate, "LCD", LCD, "NCD", NCD,
+                       "FixedRate", FixedRate, "FloatRate", FloatRate, "TranYTM", LCDFloatRate, "TranPrice", row("TranPrice"), "UnitFaceValue", row("UnitFaceValue"), "CummFV", row("CummFV"), "SCNetProceed", row("SCNetProceed"),
+                       "SettCurrency", SettCurr, "FloatIndex", FloatIndex, "DayCountBasis", ExcelBasis, "Frequency", Frequency, "ValCode", ValCode, "ReversalFlag", 0, "Remarks", Remarks)
                 If TrnCode = "II" Then
                     Upsert(holdings, 1, "qMasterID", masterID, "LCD", LCD, "NCD", NCD, "PurchaseYTM", FloatRate, "ValueYTM", FloatRate)
                 Else

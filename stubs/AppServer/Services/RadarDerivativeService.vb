@@ -50,7 +50,8 @@ Namespace Services
         End Function
 
         Public Function GetaAnalyticDataByAnalyticIDNType(ByVal AnalyticID As String, ByVal arg1 As String) As dsProRskPa.aaAAAAnalyticDataSdfDataTable Implements IRadarDerivativeService.GetaAnalyticDataByAnalyticIDNType
-            Return Filtered(New dsProRskPa.aaAAAAnalyticDataSdfDataTable)
+            ' The analytic data set of that ID and type ("BA": bond analytics).
+            Return Filtered(New dsProRskPa.aaAAAAnalyticDataSdfDataTable, "AnalyticID", AnalyticID, "AnalyticType", arg1)
         End Function
 
         ''' <summary>The interest on the principal at the yield (a fraction, as the screens' percent editors hold
@@ -138,6 +139,7 @@ Namespace Services
         End Function
 
         Public Function GetSimDailyStockRtn(ByVal GetDTStockCodeList As String) As dsProRskPa.pGetSimDailyStockRtnDataTable Implements IRadarDerivativeService.GetSimDailyStockRtn
+            ' Every stock's daily returns: the caller joins them to the fund's stocks itself.
             Return Filtered(New dsProRskPa.pGetSimDailyStockRtnDataTable)
         End Function
 
@@ -146,7 +148,11 @@ Namespace Services
         End Function
 
         Public Function LoadGENHoldingbyFundNStock(ByVal FundCode As String, ByVal StockCode As String) As DataTable Implements IRadarDerivativeService.LoadGENHoldingbyFundNStock
-            Return Filtered(Table("BoAAAPositionMstHst").Clone())
+            ' The holdings of the stock, of the fund given (every fund for "%%"), as plain rows with the holdings' typed
+            ' columns (the units as numbers: the screen adds them up).
+            Dim result As New DataTable("BoAAAPositionMstHst")
+            result.Merge(ListRows(New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode)))
+            Return result
         End Function
 
         Public Function ReverseGENEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date) As Boolean Implements IRadarDerivativeService.ReverseGENEvent

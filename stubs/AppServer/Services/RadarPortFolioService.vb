@@ -321,7 +321,8 @@ Namespace Services
         End Function
 
         Public Function GetIRSCashFlow(ByVal MasterBuyID As String) As DataTable Implements IRadarPortFolioService.GetIRSCashFlow
-            Return Listing("GetIRSCashFlow")
+            ' The swap holding's cash flows, as the cash flow listing (IRSCshFlow) reads them.
+            Return Listing("spGenIRSCashFlow", "qMasterID", MasterBuyID)
         End Function
 
         Public Function GetIRSTrnListing(ByVal FundCode As String, ByVal IRSType As String, ByVal TradeDate As Date, ByVal TradeDate2 As Date, ByVal TrnCode As String, ByVal arg5 As Boolean, ByVal arg6 As String) As DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable Implements IRadarPortFolioService.GetIRSTrnListing
@@ -549,13 +550,15 @@ Namespace Services
         Public Function ReverseIRSEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date, ByVal CheckState As String) As Boolean Implements IRadarPortFolioService.ReverseIRSEvent
             ' Each deal ticked is marked reversed on the accounting date, so it leaves the listing; with "reverse
             ' all related" ticked (CheckState 1), so are the other deals of its holding (MasterBuyID). A reversed
-            ' opening (IO, or one among all related) takes its holding off the holding list with it.
+            ' opening (IO, or one among all related) takes its holding off the holding list with it. True when a deal was
+            ' reversed (none is when none was ticked).
+            Dim reversed As Integer = 0
             For Each row As DataRow In ToTable.Rows
-                SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "qEventTrxID", Text(row("qEventTrxID")), "ReversalFlag", 1, "RevDate", RevAccDate)
+                reversed += SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "qEventTrxID", Text(row("qEventTrxID")), "ReversalFlag", 1, "RevDate", RevAccDate)
                 If CheckState = "1" Then SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "MasterBuyID", Text(row("MasterBuyID")), "ReversalFlag", 1, "RevDate", RevAccDate)
                 If (Same(row("qTrnCode"), "IO") OrElse CheckState = "1") AndAlso Text(row("MasterBuyID")) <> "" Then Delete("pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock", "qMasterID", Text(row("MasterBuyID")))
             Next
-            Return True
+            Return reversed > 0
         End Function
 
         Public Function SaveFundExpensesPayment(ByVal DT As DsProGenGST.BoAAAExpPaymentTrnDataTable, ByRef ErrMsg As String) As Boolean Implements IRadarPortFolioService.SaveFundExpensesPayment
