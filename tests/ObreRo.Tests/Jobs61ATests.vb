@@ -36,6 +36,7 @@ Public Class Jobs61ATests
                                                          Press(uc, "btnHolding")
                                                          units = uc.txtUnit.Text
                                                      End Sub)
+        Assert.Empty(Messages)
         Assert.Equal({"GENMSTJ61"}, listed.ToArray())
         Assert.Equal(250000D, CDec(units))
     End Sub
