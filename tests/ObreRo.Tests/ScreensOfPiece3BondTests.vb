@@ -147,22 +147,47 @@ Public Class ScreensOfPiece3BondTests
 
     ' ---- Bond edit / reversal wizard ----
 
+    ' Reversing settlements only, by fund: the wizard lists FUND02's bond transaction of the trade date asked (not
+    ' FUND01's, nor FUND02's of the next day, nor its equity one) with the settlement of that transaction under it.
     <Fact>
     Public Sub BondEditReversalWizardWorksOnBondsAndNeedsTheCriteriaFilled()
         SignIn()
+        Dim stamp As String = "61B" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim tradeDate As New Date(2026, 2, 3)
+        For Each trade As Object() In {New Object() {"T1", "FUND02", "BND", tradeDate}, New Object() {"T2", "FUND01", "BND", tradeDate}, New Object() {"T3", "FUND02", "BND", tradeDate.AddDays(1)}, New Object() {"T4", "FUND02", "EQT", tradeDate}}
+            AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", trade(0) & stamp, "qFundCode", trade(1), "qProductType", trade(2), "qStockCode", "MGS2030", "qTrnCode", "BP", "TradeDate", trade(3), "AccDate", trade(3), "qSettleID", "S" & trade(0) & stamp)
+            AppServer.Store.Insert("BoAAASettlementTrn", "qSettleID", "S" & trade(0) & stamp, "qFundCode", trade(1), "AccDate", trade(3), "qCurrencyCode", "MYR")
+        Next
         Dim oForm As New FormEditReversalWizard
         oForm.Init()
         Dim trail As New List(Of String)
-        OpenDialog(oForm, Sub()
-                              Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(oForm, "WizardEditReversalTran")
-                              WizardButton(wizard, wizard.NextText).PerformClick()
-                              trail.Add(wizard.SelectedPage.Name)
-                              Assert.Equal("BND", Find(Of ComboBoxEdit)(oForm, "CmbProduct").EditValue)
-                              ' No action or search option chosen: the criteria page keeps the wizard.
-                              WizardButton(wizard, wizard.NextText).PerformClick()
-                              trail.Add(wizard.SelectedPage.Name)
-                          End Sub)
-        Assert.Equal({"PgTrnCriteria", "PgTrnCriteria"}, trail)
+        Dim listed As DataTable = Nothing
+        Try
+            OpenDialog(oForm, Sub()
+                                  Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(oForm, "WizardEditReversalTran")
+                                  WizardButton(wizard, wizard.NextText).PerformClick()
+                                  trail.Add(wizard.SelectedPage.Name)
+                                  Assert.Equal("BND", Find(Of ComboBoxEdit)(oForm, "CmbProduct").EditValue)
+                                  ' No action or search option chosen: the criteria page keeps the wizard.
+                                  WizardButton(wizard, wizard.NextText).PerformClick()
+                                  trail.Add(wizard.SelectedPage.Name)
+                                  Find(Of ComboBoxEdit)(oForm, "CmbStep2Action").SelectedIndex = 1
+                                  Find(Of CheckEdit)(oForm, "chkSettOnly").Checked = True
+                                  Find(Of FendarenControls.FendarenLookUpEdit)(oForm, "CmbStep3Fund").SetMyValue("FUND02")
+                                  Find(Of DateEdit)(oForm, "dtpTradeDate").DateTime = tradeDate
+                                  WizardButton(wizard, wizard.NextText).PerformClick()
+                                  trail.Add(wizard.SelectedPage.Name)
+                                  listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(oForm, "gcTransaction").DataSource, DataTable)
+                              End Sub)
+        Finally
+            For Each trade As String In {"T1", "T2", "T3", "T4"}
+                AppServer.Store.Delete("BoAAAPositionTrn", "qEventTrxID", trade & stamp)
+                AppServer.Store.Delete("BoAAASettlementTrn", "qSettleID", "S" & trade & stamp)
+            Next
+        End Try
+        Assert.Equal({"PgTrnCriteria", "PgTrnCriteria", "PgTrnSelection"}, trail)
+        Assert.Equal({"T1" & stamp}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qEventTrxID"))).ToArray())
+        Assert.Equal({"ST1" & stamp}, listed.Rows(0).GetChildRows("Settlement").Select(Function(r) CStr(r("qSettleID"))).ToArray())
     End Sub
 
     ' ---- Stock security wizard ----

@@ -6,7 +6,7 @@ Namespace RS_RadarBond
             Inherits FendarenDataTable(Of BoAAASettlementTrnRow)
 
             Public Sub New()
-                MyBase.New("BoAAASettlementTrn", "Rselect", GetType(String))
+                MyBase.New("BoAAASettlementTrn", "AccDate", GetType(DateTime), "FXGainsAmt", GetType(Double), "qCurrencyCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qSettleID", GetType(String), "Remarks", GetType(String), "RevDate", GetType(DateTime), "SettleAmt", GetType(Double), "SettleBankAcc", GetType(String))
             End Sub
 
             Public Function NewBoAAASettlementTrnRow() As BoAAASettlementTrnRow

@@ -213,7 +213,8 @@ Namespace Services
         End Function
 
         Public Function GetFoBndTranByBreachID(ByVal BreachID As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranByBreachID
-            Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable)
+            ' The bond trades that raised the breach (their qOrderBreachID).
+            Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qOrderBreachID", BreachID)
         End Function
 
         ''' <summary>The orders whose Uploaded flag is one of the flags ("AA|AB|F"), whose transaction code,
@@ -287,7 +288,10 @@ Namespace Services
         End Function
 
         Public Function GetSettlement4Reversal(ByVal TradeDate As Date, ByVal Step3Fund As String) As DsProGenBo.BoAAASettlementTrnDataTable Implements IRadarBondService.GetSettlement4Reversal
-            Return Filtered(New DsProGenBo.BoAAASettlementTrnDataTable)
+            ' The settlements (not reversed) of the fund's transactions traded on the trade date (every fund's, where none
+            ' is named): the edit and reversal wizard lists them under their transactions (by SettleID) to reverse.
+            Dim settled As New HashSet(Of String)(Table("BoAAAPositionTrn").Select().Where(Function(r) Matches(r, {"qFundCode", KeyOrAll(Step3Fund)}) AndAlso InRange(r, "TradeDate", TradeDate, TradeDate)).Select(Function(r) If(Text(r("qSettleID")), "")), StringComparer.OrdinalIgnoreCase)
+            Return RowsWhere(New DsProGenBo.BoAAASettlementTrnDataTable, Function(r) If(Text(r("qSettleID")), "") <> "" AndAlso settled.Contains(Text(r("qSettleID"))) AndAlso Not (r.Table.Columns.Contains("ReversalFlag") AndAlso Text(r("ReversalFlag")) = "1"))
         End Function
 
         ''' <summary>The yield (a fraction) of a short-term bond priced as a discount instrument, the inverse of
@@ -304,7 +308,24 @@ Namespace Services
         End Function
 
         Public Function GetTrnbyFundStockTradeDTProdType(ByVal Step3Fund As String, ByVal Step3Stock As String, ByVal Product As String, ByVal TrnMode As String, ByVal TradeDate As Date) As DsProGenBo.pvBoAAAPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable Implements IRadarBondService.GetTrnbyFundStockTradeDTProdType
-            Return Filtered(New DsProGenBo.pvBoAAAPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable)
+            ' The transactions (not reversed) of the product type traded on the trade date, of the fund, the stock or the
+            ' transaction code asked (the wizard names one of them), each with its settlement (SettleID, blank while unsettled)
+            ' and its amounts (0 where none is stored).
+            Dim result As New DsProGenBo.pvBoAAAPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable
+            Dim trades As DataTable = Table("BoAAAPositionTrn")
+            For Each trade As DataRow In trades.Select().Where(Function(r) Matches(r, {"qProductType", KeyOrAll(Product), "qFundCode", KeyOrAll(Step3Fund), "qStockCode", KeyOrAll(Step3Stock), "qTrnCode", KeyOrAll(TrnMode)}) AndAlso
+                                                                   InRange(r, "TradeDate", TradeDate, TradeDate) AndAlso Not (trades.Columns.Contains("ReversalFlag") AndAlso Text(r("ReversalFlag")) = "1"))
+                Dim row As DataRow = result.NewRow()
+                For Each column As DataColumn In result.Columns
+                    Dim source As String = If(column.ColumnName = "SettleID", "qSettleID", column.ColumnName)
+                    If trades.Columns.Contains(source) Then row(column) = ToType(trade(source), column.DataType)
+                    If IsDBNull(row(column)) AndAlso column.DataType Is GetType(Double) Then row(column) = 0.0
+                Next
+                If IsDBNull(row("SettleID")) Then row("SettleID") = ""
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetTrnbyMstBuyIDAccDate(ByVal MasterBuyID As String, ByVal AccDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarBondService.GetTrnbyMstBuyIDAccDate
@@ -312,7 +333,18 @@ Namespace Services
         End Function
 
         Public Function InitializeBondPurchaseDT(ByVal Fund As String, ByVal BndStock As String, ByVal Period As Integer, ByVal AccDate As Date) As DataTable Implements IRadarBondService.InitializeBondPurchaseDT
-            Return Filtered(Table("InitializeBondPurchaseDT").Clone())
+            ' The purchase grid's allocation table (BndDTwithLimit) holding the row of the fund named, with its veto and its
+            ' room under its limits for the bond; no row where no fund is named.
+            Dim result As New DataTable("BondPurchaseTrn")
+            BndDTwithLimit(result, BndStock, "B", Period, AccDate, "A", False, False)
+            If Not String.IsNullOrEmpty(Fund) Then
+                Dim row As DataRow = result.NewRow()
+                row("qFundCode") = Fund
+                result.Rows.Add(row)
+                AssignVetoandLimitTable(result, BndStock, "B", Period, AccDate)
+            End If
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function LoadBondHoldingbyStock(ByVal StockCode As String, ByVal AccDate As Date, ByVal TValue As Integer, ByVal Action As String, ByVal Backdated As Integer) As DataTable Implements IRadarBondService.LoadBondHoldingbyStock

@@ -196,7 +196,8 @@ Namespace Services
         End Function
 
         Public Function GetFoCshTranByBreachID(ByVal BreachID As String) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetFoCshTranByBreachID
-            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable)
+            ' The cash deals that raised the breach (their qOrderBreachID).
+            Return Filtered(New DsProCshFo.FoCshPositionTrnDataTable, "qOrderBreachID", BreachID)
         End Function
 
         Public Function GetGlobalLimit(ByVal GetBoBizDate As Date) As DsProCshBo.sp_GenGlobalLimitDataTable Implements IRadarCashService.GetGlobalLimit

@@ -274,11 +274,13 @@ Namespace Services
         End Function
 
         Public Function GetFoEqtOrderByAlloBreachID(ByVal BreachID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderByAlloBreachID
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+            ' The orders whose allocation raised the breach (their qAlloBreachID).
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qAlloBreachID", BreachID)
         End Function
 
         Public Function GetFoEqtOrderByOrderBreachID(ByVal BreachID As String) As DsProEqtFo.FoEqtPositionTrnDataTable Implements IRadarStockService.GetFoEqtOrderByOrderBreachID
-            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable)
+            ' The orders that raised the breach (their qOrderBreachID).
+            Return ListRows(New DsProEqtFo.FoEqtPositionTrnDataTable, "qOrderBreachID", BreachID)
         End Function
 
         Public Function GetFoEqtOrderData_BrokerByStock(ByVal Stock As String) As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectByBrokerDataTable Implements IRadarStockService.GetFoEqtOrderData_BrokerByStock

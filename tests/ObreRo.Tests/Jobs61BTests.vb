@@ -1,0 +1,63 @@
+Imports DevExpress.XtraEditors
+Imports ObreRo
+
+''' <summary>Issue 61 part 6: a breach approved or rejected acts on its own trade, through the breach approval screen.</summary>
+Public Class Jobs61BTests
+
+    ' COMPLIANCE > Breach Approval: each breach opened from the list and decided acts on the trade that raised it. An
+    ' equity order breach approved marks its order's group A (another breach's order stays OB); a bond breach rejected
+    ' cancels its own trade (AB to AC); a cash breach approved frees its own deal (F), another deal staying as it was.
+    <Fact>
+    Public Sub BreachDecisionActsOnItsOwnTrade()
+        SignIn()
+        Dim stamp As String = "61B" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim tradeDate As New Date(2026, 1, 9)
+        For Each breach As String() In {New String() {"E", "EQT", "ORD"}, New String() {"B", "BND", "ORD"}, New String() {"C", "CSH", "ORD"}}
+            AppServer.Store.Insert("_FoAAABreachAprTrn", "qBreachID", breach(0) & stamp, "TradeDate", tradeDate, "qFundCode", "FUND01", "qStockCode", "MGS2030", "qProductType", breach(1), "BreachType", breach(2), "FaceValue", 1000, "ApprovalFlag", "P", "KeyInBy", "admin", "KeyInDate", tradeDate)
+        Next
+        AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", "EO1" & stamp, "OrderGrpID", "EG1" & stamp, "qOrderBreachID", "X" & stamp, "qFundCode", "FUND01", "qStockCode", "1155", "Uploaded", "OB")
+        AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", "EO2" & stamp, "OrderGrpID", "EG2" & stamp, "qOrderBreachID", "E" & stamp, "qFundCode", "FUND01", "qStockCode", "1155", "Uploaded", "OB")
+        AppServer.Store.Insert("FoBndPositionTrn", "qBndTrnID", "BT" & stamp, "qOrderBreachID", "B" & stamp, "qFundCode", "FUND01", "qStockCode", "MGS2030", "Uploaded", "AB")
+        AppServer.Store.Insert("FoCshPositionTrn", "qCshTrnID", "CT1" & stamp, "qOrderBreachID", "X" & stamp, "qFundCode", "FUND01", "Uploaded", "B")
+        AppServer.Store.Insert("FoCshPositionTrn", "qCshTrnID", "CT2" & stamp, "qOrderBreachID", "C" & stamp, "qFundCode", "FUND01", "Uploaded", "B")
+        Dim uploaded = Function(table As String, key As String, id As String) Convert.ToString(AppServer.Store.Table(table).Select().Single(Function(r) Convert.ToString(r(key)) = id)("Uploaded"))
+        Try
+            Dim UC As New UCComplianceBreach
+            OpenTab(UC, "Breach Approval",
+                    Sub()
+                        Dim decide = Sub(productIndex As Integer, breachID As String, button As String)
+                                         Find(Of ComboBoxEdit)(UC, "CmbProductType").SelectedIndex = productIndex
+                                         Find(Of DateEdit)(UC, "dtTradeDate").DateTime = tradeDate
+                                         Press(UC, "btnBrowse")
+                                         Dim view = ViewOf(UC, "gcBreachTran")
+                                         view.FocusedRowHandle = ShownIn(view, "qBreachID").IndexOf(breachID)
+                                         WhenShown(Of FormRadarAuditBreachDetails)(Sub(f)
+                                                                                       Find(Of MemoEdit)(f, "mmRemarks").Text = "Decided by the compliance officer"
+                                                                                       Answers.Enqueue(DialogResult.Yes)
+                                                                                       Press(f, button)
+                                                                                   End Sub)
+                                         DoubleClickGrid(Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcBreachTran"))
+                                     End Sub
+                        decide(3, "E" & stamp, "btnApprove")
+                        decide(0, "B" & stamp, "btnReject")
+                        decide(1, "C" & stamp, "btnApprove")
+                    End Sub)
+            Assert.Equal("A", uploaded("FoEqtPositionTrn", "qStkTrnID", "EO2" & stamp))
+            Assert.Equal("OB", uploaded("FoEqtPositionTrn", "qStkTrnID", "EO1" & stamp))
+            Assert.Equal("AC", uploaded("FoBndPositionTrn", "qBndTrnID", "BT" & stamp))
+            Assert.Equal("F", uploaded("FoCshPositionTrn", "qCshTrnID", "CT2" & stamp))
+            Assert.Equal("B", uploaded("FoCshPositionTrn", "qCshTrnID", "CT1" & stamp))
+            Assert.Equal({"A", "R", "A"}, {"E", "B", "C"}.Select(Function(p) Convert.ToString(AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = p & stamp)("ApprovalFlag"))).ToArray())
+        Finally
+            AppServer.Store.Delete("FoEqtPositionTrn", "qStkTrnID", "EO1" & stamp)
+            AppServer.Store.Delete("FoEqtPositionTrn", "qStkTrnID", "EO2" & stamp)
+            AppServer.Store.Delete("FoBndPositionTrn", "qBndTrnID", "BT" & stamp)
+            AppServer.Store.Delete("FoCshPositionTrn", "qCshTrnID", "CT1" & stamp)
+            AppServer.Store.Delete("FoCshPositionTrn", "qCshTrnID", "CT2" & stamp)
+            For Each product As String In {"E", "B", "C"}
+                AppServer.Store.Delete("_FoAAABreachAprTrn", "qBreachID", product & stamp)
+            Next
+        End Try
+    End Sub
+
+End Class
