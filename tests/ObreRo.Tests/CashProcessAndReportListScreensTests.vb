@@ -131,11 +131,11 @@ Public Class CashProcessAndReportListScreensTests
             setting("S_Value") = ""
             IO.Directory.Delete(folder, True)
         End Try
-        Assert.Equal({"FUND01|MBB|N|0.035|30", "FUND02|CIMB|M|0.0325|7"},
+        Assert.Equal({"FUND01|BNK01|N|0.035|30", "FUND02|CPP5|M|0.0325|7"},
                      placed.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r("qFundCode"), r("qCPCode"), r("Flag"), r("InterestRate"), r("Tenor"))).ToArray())
         ' The maturity row with an unknown counterparty is refused; the others are listed with their mapped codes.
         Assert.Contains("Invalid Counter Party", Messages)
-        Assert.Equal({"FUND01|MBB|M|1000000|0.035", "FUND02|CIMB|C|500000|0.0325"},
+        Assert.Equal({"FUND01|BNK01|M|1000000|0.035", "FUND02|CPP5|C|500000|0.0325"},
                      matured.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r("qFundCode"), r("qCPCode"), r("Flag"), r("UnitFaceValue"), r("InterestRate"))).ToArray())
         Assert.Contains("System successfully processed 2 placements (local)", log)
         Assert.Contains("System successfully processed XENOS Maturity 2 records", log)

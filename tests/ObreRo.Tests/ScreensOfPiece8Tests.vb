@@ -140,6 +140,14 @@ Public Class ScreensOfPiece8Tests
                                          Press(ucTemp, "BtnSearch")
                                          Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GCAgentListing")
                                          Assert.Equal(New String() {"AGT01"}, ListedIn(grid, "qAgentCode").ToArray())
+                                         ' Its override history is that of the close dates chosen: none from September to
+                                         ' November 2026, OVR0001 (closed 2 January) over January 2026.
+                                         Dim overrideIDs = Function() CType(grid.DataSource, DataTable).DataSet.Tables.Cast(Of DataTable).Where(Function(t) t.TableName = "AgentOverride").SelectMany(Function(t) t.Rows.Cast(Of DataRow)).Select(Function(r) CStr(r("qOverrideID"))).ToArray()
+                                         Assert.Empty(overrideIDs())
+                                         Find(Of DateEdit)(ucTemp, "dtpStartDate").EditValue = New Date(2026, 1, 1)
+                                         Find(Of DateEdit)(ucTemp, "dtpEndDate").EditValue = New Date(2026, 1, 31)
+                                         Press(ucTemp, "BtnSearch")
+                                         Assert.Equal(New String() {"OVR0001"}, overrideIDs())
                                      End Sub)
     End Sub
 
@@ -584,6 +592,22 @@ Public Class ScreensOfPiece8Tests
         Assert.Equal(80D, Convert.ToDecimal(legs(0)("TranUnit")))
         Assert.Equal(-100.46D, Convert.ToDecimal(legs(1)("TranUnit")))
         Assert.Equal(Convert.ToString(legs(0)("qUTFGroupID")), Convert.ToString(legs(1)("qUTFGroupID")))
+
+        ' Its Cancel cancels the two legs of the switch chosen and no other UTF trade.
+        Dim others = Function() StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) <> fund).Select(Function(r) r("qUTFTrnID") & "/" & r("Uploaded")).ToArray()
+        Dim before As String() = others()
+        Dim ucCancel As New UcUTFFundSwitch
+        Tab(ucCancel, "Fund Switch Screen", Sub()
+                                                Dim view = ViewOf(ucCancel, "GridControlFundSwitch")
+                                                Dim rows = CType(view.GridControl.DataSource, DataTable)
+                                                view.FocusedRowHandle = view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qFundCode = '" & fund & "' AND qTrnCode = 'UO'")(0)))
+                                                Dim buttons = CType(view.Columns("Edit").ColumnEdit, Repository.RepositoryItemButtonEdit)
+                                                Answers.Enqueue(DialogResult.OK)
+                                                GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(buttons, New Object() {buttons, New Controls.ButtonPressedEventArgs(buttons.Buttons(1))})
+                                            End Sub)
+        Assert.Contains("Cancel Done", Messages)
+        Assert.All(StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) = fund), Sub(r) Assert.Equal("C", Convert.ToString(r("Uploaded"))))
+        Assert.Equal(before, others())
     End Sub
 
     ' ---- UTF: unit transfer ----
@@ -731,6 +755,21 @@ Public Class ScreensOfPiece8Tests
                                           Find(Of RadioGroup)(ucTemp, "rdgBusinessType").SelectedIndex = 0
                                           Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "CmbAgentCode").SetMyValue("AGT01")
                                           Assert.Equal(New String() {"Upfront Commission", "Trailer Fee"}, ListedIn(grid, "CommType").ToArray())
+                                          ' The payments made on 2 January 2026 (every agent's): AGT01's APY0001, whose
+                                          ' details are the overrides it paid (OVR0001).
+                                          Find(Of DateEdit)(ucTemp, "dtpEPaymentDate").EditValue = New Date(2026, 1, 2)
+                                          Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "cmbEAgentCode").SetMyValue("ALL")
+                                          Press(ucTemp, "BtnEList")
+                                          Dim payments As GridControl = Find(Of GridControl)(ucTemp, "gcPmtTran")
+                                          Assert.Equal(New String() {"APY0001"}, ListedIn(payments, "qTranID").ToArray())
+                                          Dim paid As List(Of String) = Nothing
+                                          WhenShown(Of FormRAGAgentPaymentDetails)(Sub(f)
+                                                                                       paid = ListedIn(Find(Of GridControl)(f, "gcPmtTranDetails"), "qOverrideID")
+                                                                                       f.Close()
+                                                                                   End Sub)
+                                          CType(payments.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+                                          DoubleClickGrid(payments)
+                                          Assert.Equal(New String() {"OVR0001"}, paid.ToArray())
                                       End Sub)
     End Sub
 

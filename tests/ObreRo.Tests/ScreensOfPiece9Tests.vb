@@ -19,7 +19,7 @@ Public Class ScreensOfPiece9Tests
         SignIn()
         Dim oUC As New ObreRo.UcUTFStockPrice
         Dim valueDate As Date = UniqueDate()
-        Dim listed As DataTable = Nothing
+        Dim listed As DataTable = Nothing, fundHouseRows As List(Of String) = Nothing
         Dim savedCodes As New List(Of String)
         OpenTab(oUC, "UTF Stock Price", Sub()
                                             Find(Of DateEdit)(oUC, "dtpValueDate").EditValue = valueDate
@@ -38,7 +38,12 @@ Public Class ScreensOfPiece9Tests
                                             Next
                                             Press(oUC, "btnSave")
                                             listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice").DataSource, DataTable)
+                                            ' One fund house's UTFs only: FHL01's UTF001 and UTF002.
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbIFundHouse").SetMyValue("FHL01")
+                                            Press(oUC, "btnNew")
+                                            fundHouseRows = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice"), "qStockCode")
                                         End Sub)
+        Assert.Equal({"UTF001", "UTF002"}, fundHouseRows.OrderBy(Function(c) c).ToArray())
         Assert.Contains("Saved!", Messages)
         For i As Integer = 0 To savedCodes.Count - 1
             Dim stored = FendarenServices.RadarUTFService.GetUnitPricesTrnbyStockValuedate(savedCodes(i), valueDate)

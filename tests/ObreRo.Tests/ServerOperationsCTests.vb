@@ -35,12 +35,17 @@ Public Class ServerOperationsCTests
             AppServer.Store.Insert("Lod_Main", "AgentCode", agent, "AccPolicyNo", entry(0), "ProductCode", "UTF001", "ClientCode", "P0901", "CovenantCode", "COV01",
                                    "qFundCode", "P0901WO", "Status", entry(1), "KeyInBy", "admin", "KeyInDate", Date.Today, "EffectiveDate", Date.Today)
         Next
-        Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
+        Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing, searched As List(Of String) = Nothing
         Dim uc As New ObreRo.UcRAGLodgement
         OpenTab(uc, "Lodgement", Sub()
                                      WhenShown(Of ObreRo.FormRAGLodgement_AgentLodge)(
                                          Sub(window)
                                              Dim grid = Find(Of GridControl)(window, "GridControl1")
+                                             ' The search is of the policy number typed.
+                                             Find(Of TextEdit)(window, "txtAccPolicyNo").Text = matched
+                                             Press(window, "BtnSearch")
+                                             searched = ListedIn(grid, "AccPolicyNo")
+                                             Find(Of TextEdit)(window, "txtAccPolicyNo").Text = ""
                                              Press(window, "BtnSearch")
                                              before = ListedIn(grid, "AccPolicyNo")
                                              SelectRows(grid, "AccPolicyNo", pending, matched)
@@ -50,6 +55,7 @@ Public Class ServerOperationsCTests
                                          End Sub)
                                      Press(uc, "btnListAgentLodge")
                                  End Sub)
+        Assert.Equal({matched}, searched.ToArray())
         Assert.Contains(pending, before)
         Assert.Contains(Messages, Function(m) m.Contains("(1 record(s) deleted)"))
         Assert.DoesNotContain(pending, after)

@@ -160,7 +160,8 @@ Public Class UtfScreensTests
     ' the charges are worked out from the agent's commission chart (AGENTC01 rank 1, UTF: 1% on the gross
     ' amount, charge code CHG02), the campaign (upfront -0.5%, commission 0.25% on the net amount) and
     ' the upfront tax (MY 8%); an order with no amount or units is refused; a purchase of a stock for a
-    ' fund through an agent takes its charges, is added to the list and saved, and is listed again.
+    ' fund through an agent takes its charges, is added to the list and saved, and is listed again;
+    ' double-clicked there, it is loaded for editing.
     <Fact>
     Public Sub UtfEntryAddsAPurchaseWithItsChargesAndSavesIt()
         SignIn()
@@ -170,7 +171,7 @@ Public Class UtfScreensTests
         Dim UC As New ObreRo.UcUTFEntry()
         Dim refused As String() = Nothing, chargeCode As String = Nothing, saved As String() = Nothing
         Dim tradeDate As Object = Nothing, relisted As List(Of String) = Nothing, filled As String() = Nothing
-        Dim charges As String() = Nothing, chargeMessages As String() = Nothing
+        Dim charges As String() = Nothing, chargeMessages As String() = Nothing, edited As Object() = Nothing, editMessages As String() = Nothing
         Dim reference As String = "REF5-" & Guid.NewGuid().ToString("N").Substring(0, 6)
         OpenTab(UC, "UTF Entry", Sub()
                                      Dim tradeDateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtpTradeDate")
@@ -201,7 +202,15 @@ Public Class UtfScreensTests
                                      Press(UC, "btnAddToGrid")
                                      Press(UC, "btnSave")
                                      saved = Messages.ToArray()
-                                     relisted = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcOrderList"), "ThirdPartyRefId")
+                                     Dim orders = Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcOrderList")
+                                     relisted = ListedIn(orders, "ThirdPartyRefId")
+                                     ' The saved order double-clicked is loaded for editing.
+                                     Messages.Clear()
+                                     CType(orders.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = relisted.IndexOf(reference)
+                                     Dim savedID As String = ListedIn(orders, "qUTFTrnID")(relisted.IndexOf(reference))
+                                     DoubleClickGrid(orders)
+                                     edited = {CStr(Find(Of DevExpress.XtraEditors.TextEdit)(UC, "txtOrderID").EditValue) = savedID, Find(Of DevExpress.XtraEditors.TextEdit)(UC, "txtReferenceId").Text, CStr(Find(Of DevExpress.XtraEditors.CalcEdit)(UC, "calcProceed").Value)}
+                                     editMessages = Messages.ToArray()
                                  End Sub)
         Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0), CDate(tradeDate))
         Assert.Equal({"AGT01", "BANKAC01", "CAMPAI01"}, filled)
@@ -221,6 +230,8 @@ Public Class UtfScreensTests
         Assert.Equal(50D, CDec(row("BaseCommAmt")))
         Assert.Equal("BANKAC01", CStr(row("qBankAccNo")))
         Assert.Contains(reference, relisted)
+        Assert.Empty(editMessages)
+        Assert.Equal(New Object() {True, reference, "5000"}, edited)
         ' Stored as an order of its own, in no order yet and pending approval (the sample company approves
         ' its transactions), keyed in by admin: Transaction Approval lists it on its trade day, where admin
         ' may not approve it and newuser does; then UTF Order Grouping lists it pending and groups it.
@@ -272,7 +283,8 @@ Public Class UtfScreensTests
         Assert.NotEqual("", CStr(StoreRows("FoUTFPositionTrn", "qUTFTrnID = '" & trnID & "'").Single()("qUTFOrderID")))
     End Sub
 
-    ' UTF > UTF Matching: the counterparty list names the fund houses of the approved orders; the
+    ' UTF > UTF Matching: the counterparty list names the fund houses of the approved orders (each
+    ' order names one); the listing names the order's fund house; the
     ' approved order picked from the listing is listed at its day's price; a transaction with no
     ' units is refused, and once its units are entered both are matched.
     <Fact>
@@ -280,11 +292,15 @@ Public Class UtfScreensTests
         SignIn()
         Dim ucUTFMatch As New ObreRo.UcUTFMatching
         Dim listed As List(Of String) = Nothing, price As Decimal = 0, refused As String() = Nothing, fundHouse As Object = Nothing
+        Dim fundHouses As String() = Nothing, listedFundHouses As List(Of String) = Nothing
         OpenTab(ucUTFMatch, "UTF Matching", Sub()
                                                 PickFromList(ucUTFMatch, "cmbCPCode", "FH5")
-                                                fundHouse = CType(Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFMatch, "cmbCPCode").Properties.DataSource, DataTable).Select("qCPCode = 'FH5'")(0)("CPName")
+                                                Dim houses = CType(Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFMatch, "cmbCPCode").Properties.DataSource, DataTable)
+                                                fundHouse = houses.Select("qCPCode = 'FH5'")(0)("CPName")
+                                                fundHouses = houses.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qCPCode"))).ToArray()
                                                 WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
                                                                                              Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
+                                                                                             listedFundHouses = ListedIn(rows, "CPName")
                                                                                              CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf("UTFM5-01")
                                                                                              Press(f, "btnEdit")
                                                                                          End Sub)
@@ -302,6 +318,9 @@ Public Class UtfScreensTests
                                                 Press(ucUTFMatch, "BtnSave")
                                             End Sub)
         Assert.Equal("Mu Asset Management", fundHouse)
+        Assert.DoesNotContain("", fundHouses)
+        Assert.Contains("FHL01", fundHouses)
+        Assert.Equal({"Mu Asset Management", "Mu Asset Management"}, listedFundHouses.ToArray())
         Assert.Equal({"UTFM5T1", "UTFM5T2"}, listed.OrderBy(Function(x) x).ToArray())
         Assert.Equal(0.5D, price)
         Assert.Equal({"Unit / Amount cannot be zero. Please check highlighted rows."}, refused)

@@ -6,7 +6,7 @@ Namespace RS_RadarUTF
             Inherits FendarenDataTable(Of sp_GetUnitTransferByDateNGroupIDRow)
 
             Public Sub New()
-                MyBase.New("sp_GetUnitTransferByDateNGroupID", "Edit", GetType(String))
+                MyBase.New("sp_GetUnitTransferByDateNGroupID", "Edit", GetType(String), "ID", GetType(String), "StockCode", GetType(String), "FundFrom", GetType(String), "AgentFrom", GetType(String), "FundTo", GetType(String), "AgentTo", GetType(String), "TradeDate", GetType(DateTime), "ValueDate", GetType(DateTime), "Units", GetType(Decimal), "Amount", GetType(Decimal), "TransferFee", GetType(Decimal), "ExcludeCost", GetType(Boolean), "FullTransfer", GetType(Boolean), "Uploaded", GetType(String))
             End Sub
 
             Public Function Newsp_GetUnitTransferByDateNGroupIDRow() As sp_GetUnitTransferByDateNGroupIDRow

@@ -6,7 +6,7 @@ Namespace RS_RadarUTF
             Inherits FendarenDataTable(Of sp_tmpUTFDailyIncomeDistTrnGetDataRow)
 
             Public Sub New()
-                MyBase.New("sp_tmpUTFDailyIncomeDistTrnGetData", "DistMethod", GetType(String), "DividendEqualization", GetType(String), "ExDate", GetType(DateTime), "ForeignTaxation", GetType(String), "FundName", GetType(String), "LocalTaxation", GetType(String), "NetDistAmount", GetType(Decimal), "NonAllowableExp", GetType(String), "NonTaxableInc", GetType(String), "OriNetDistAmount", GetType(Decimal), "Select", GetType(String), "TaxableIncome", GetType(Decimal), "TotalDistribution", GetType(String), "Units", GetType(Decimal), "WTHTaxAmt", GetType(Decimal), "qFundCode", GetType(String), "qStockCode", GetType(String))
+                MyBase.New("sp_tmpUTFDailyIncomeDistTrnGetData", "DistMethod", GetType(String), "DividendEqualization", GetType(String), "ExDate", GetType(DateTime), "ForeignTaxation", GetType(String), "FundName", GetType(String), "LocalTaxation", GetType(String), "NetDistAmount", GetType(Decimal), "NonAllowableExp", GetType(String), "NonTaxableInc", GetType(String), "TaxableIncome", GetType(Decimal), "TotalDistribution", GetType(String), "Units", GetType(Decimal), "WTHTaxAmt", GetType(Decimal), "qFundCode", GetType(String), "qStockCode", GetType(String))
             End Sub
 
             Public Function Newsp_tmpUTFDailyIncomeDistTrnGetDataRow() As sp_tmpUTFDailyIncomeDistTrnGetDataRow

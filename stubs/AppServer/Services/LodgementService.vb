@@ -54,7 +54,11 @@ Namespace Services
         End Sub
 
         Public Function Lod_Main_Get(ByVal CmbAgentCode As String, ByVal txtAccPolicyNo As String, ByVal CmbStockCode As String, ByVal dtpLodgeDateFr As String, ByVal dtpLodgeDateTo As String) As DsProAgyBo.Lod_MainDataTable Implements ILodgementService.Lod_Main_Get
-            Return Rows(New DsProAgyBo.Lod_MainDataTable)
+            ' The lodgements of the agent, account/policy number and product (empty or %% for all),
+            ' keyed in (lodged) from the first date to the second (either empty for no bound).
+            Dim since As Date = If(IsDate(dtpLodgeDateFr), CDate(dtpLodgeDateFr), Date.MinValue)
+            Dim upTo As Date = If(IsDate(dtpLodgeDateTo), CDate(dtpLodgeDateTo), Date.MaxValue.AddDays(-1))
+            Return RowsWhere(New DsProAgyBo.Lod_MainDataTable, Function(row) Matches(row, {"AgentCode", KeyOrAll(CmbAgentCode), "AccPolicyNo", KeyOrAll(txtAccPolicyNo), "ProductCode", KeyOrAll(CmbStockCode)}) AndAlso InRange(row, "KeyInDate", since, upTo))
         End Function
 
         Public Sub Lod_Main_Insert(ByVal DtAgentLod As DsProAgyBo.Lod_MainDataTable) Implements ILodgementService.Lod_Main_Insert

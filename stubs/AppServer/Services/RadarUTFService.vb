@@ -137,7 +137,8 @@ Namespace Services
         End Function
 
         Public Function GetCurentUTFHolding(ByVal gccFundCode As String, ByVal StockCode As String) As Decimal Implements IRadarUTFService.GetCurentUTFHolding
-            Return 0
+            ' The fund's units of the UTF: its positions' units on the latest date each is held.
+            Return CDec(LatestHoldings("qFundCode", gccFundCode, "qStockCode", StockCode).Sum(Function(r) Num(r("UnitFaceValue"))))
         End Function
 
         Public Function GetCurrentUnitsValueforRedemption(ByVal TradeDate As Date, ByVal FundCode As String, ByVal FundFrom As String, ByVal OrderID As String, ByVal AgentFrom As String, ByVal FundCompanyID As String) As DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable Implements IRadarUTFService.GetCurrentUnitsValueforRedemption
@@ -162,7 +163,8 @@ Namespace Services
         End Function
 
         Public Function GetDailyIncomeDistribution(ByVal DailyStockCode As String, ByVal yyyy As String, ByVal yyyy2 As String) As DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable Implements IRadarUTFService.GetDailyIncomeDistribution
-            Return Filtered(New DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable)
+            ' The daily distributions of the UTF with an ex-date from the first date to the second (dd-MMM-yyyy).
+            Return FilteredBetween(New DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable, "ExDate", CDate(yyyy), CDate(yyyy2), "qStockCode", DailyStockCode)
         End Function
 
         ''' <summary>
@@ -246,7 +248,8 @@ Namespace Services
         End Function
 
         Public Function GetFOUTFTrnByGrpID(ByVal SwitchGrpID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByGrpID
-            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable)
+            ' The legs of the switch or unit transfer (their group ID).
+            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qUTFGroupID", If(SwitchGrpID, ""))
         End Function
 
         Public Function GetFOUTFTrnByOrderID(ByVal OrderID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByOrderID
@@ -254,7 +257,7 @@ Namespace Services
         End Function
 
         Public Function GetFOUTFTrnByTrnID(ByVal TrnID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByTrnID
-            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable)
+            Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qUTFTrnID", If(TrnID, ""))
         End Function
 
         Public Function GetIncomeDistEventByID(ByVal EventID As String) As DsProUTFFo.aaUTFIncomeDistEventDataTable Implements IRadarUTFService.GetIncomeDistEventByID
@@ -391,8 +394,19 @@ Namespace Services
             Return If(IsNumeric(rounding), CInt(rounding), 4)
         End Function
 
+        ''' <summary>The unit transfers of the group ID given (a pattern, %% for all): one row a transfer, its
+        ''' out leg (UK) and in leg (UJ) joined by their group ID (ID), as Unit Transfer lists and edits them.</summary>
         Public Function GetUnitTransferByGroupID(ByVal arg0 As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable Implements IRadarUTFService.GetUnitTransferByGroupID
-            Return Filtered(New DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable)
+            Dim result As New DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable
+            Dim legs As DsProUTFFo.FoUTFPositionTrnDataTable = Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qUTFGroupID", arg0)
+            For Each out As DataRow In legs.Select("qTrnCode = 'UK'")
+                Dim into As DataRow = legs.Select("qTrnCode = 'UJ' AND qUTFGroupID = '" & Text(out("qUTFGroupID")).Replace("'", "''") & "'").FirstOrDefault()
+                If into Is Nothing Then Continue For
+                result.Rows.Add("", out("qUTFGroupID"), out("qStockCode"), out("qFundCode"), out("qAgentCode"), into("qFundCode"), into("qAgentCode"), out("TradeDate"), out("ValueDate"),
+                                into("TranUnit"), into("GrossProceed"), out("TransferFee"), out("ExcludeCost"), out("FullRedemption"), out("Uploaded"))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         ''' <summary>
@@ -481,13 +495,20 @@ Namespace Services
             Return FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable, "qTrnCode", Mode)
         End Function
 
-        ''' <summary>The orders of the account and fund ("%%" for all), as the columns of the order table and the names the view joins.</summary>
+        ''' <summary>The orders of the account and fund ("%%" for all), as the columns of the order table and the names the view joins
+        ''' (the account's fund name, the unit trust's name; the original account code as stored, else none).</summary>
         Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarUTFService.GetUTFEntryView
             Dim view As New DataTable("FoUTFPositionTrn")
             view.Merge(Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qFundCode", Acc, "qStockCode", FundCode))
             For Each name As String In {"FundName", "StockName", "OriAccountCode"}
                 view.Columns.Add(name, GetType(String))
             Next
+            For Each order As DataRow In view.Rows
+                order("FundName") = Desc("FundName", "aaAAAFundSdf", "qFundCode", order("qFundCode"))
+                order("StockName") = Desc("StockName", "aaAAASecuritySdf", "qStockCode", order("qStockCode"))
+                order("OriAccountCode") = Desc("OriAccountCode", "FoUTFPositionTrn", "qUTFTrnID", order("qUTFTrnID"))
+            Next
+            view.AcceptChanges()
             Return view
         End Function
 
@@ -497,8 +518,8 @@ Namespace Services
 
         Public Function GetUTFFOListing(ByVal CPCode As String, ByVal AccType As String, ByVal TrnType As String, ByVal UploadedFlag As String) As DsProUTFFo.spUTFFoListingDataTable Implements IRadarUTFService.GetUTFFOListing
             ' The orders of a counterparty (none with no counterparty, as the query's LIKE leaves them
-            ' out) and of the mode's transaction codes, with the stock's name and the code's group the
-            ' listing joins.
+            ' out) and of the mode's transaction codes, with the stock's name, the counterparty's name
+            ' and the code's group the listing joins.
             Dim groups As New Dictionary(Of String, String) From {{"UP", "Purchase"}, {"UN", "Purchase"}, {"US", "Sale"}, {"UT", "Sale"}, {"UI", "Switch In"}, {"UO", "Switch Out"}, {"UJ", "Transfer In"}, {"UK", "Transfer Out"}}
             Dim modes As New Dictionary(Of String, String) From {{"ORDER", "UP|UN|US|UT"}, {"SWITCH", "UI|UO"}, {"TRANSFER", "UJ|UK"}}
             Dim listing = OfCodes(OfCodes(FilteredFrom("FoUTFPositionTrn", New DsProUTFFo.spUTFFoListingDataTable, "qCPCode", CPCode), "Uploaded", UploadedFlag), "qTrnCode", If(modes.ContainsKey(If(TrnType, "")), modes(TrnType), Nothing))
@@ -508,6 +529,7 @@ Namespace Services
                     Continue For
                 End If
                 If Convert.ToString(row("StockName")) = "" Then row("StockName") = If(Find("StockName", "aaAAASecuritySdf", "qStockCode", row("qStockCode")), "")
+                row("CPName") = Desc("CPName", "aaAAACounterPartySdf", "qCPCode", row("qCPCode"))
                 If Convert.ToString(row("TrnGroup")) = "" AndAlso groups.ContainsKey(Convert.ToString(row("qTrnCode"))) Then row("TrnGroup") = groups(CStr(row("qTrnCode")))
             Next
             listing.AcceptChanges()
@@ -565,7 +587,8 @@ Namespace Services
         End Function
 
         Public Function getUTFSecurityByStockCodeFundHouse(ByVal StockCodeI As String, ByVal FundHouse As String) As DsProUTFFo.aaUTFSecurityPdfDataTable Implements IRadarUTFService.getUTFSecurityByStockCodeFundHouse
-            Return Filtered(New DsProUTFFo.aaUTFSecurityPdfDataTable)
+            ' The UTFs of the fund house (stock code and fund house as patterns, %% for all).
+            Return Filtered(New DsProUTFFo.aaUTFSecurityPdfDataTable, "qStockCode", StockCodeI, "qCPCode", FundHouse)
         End Function
 
         Public Function GetUTFSetProcessAccDate(ByVal AccDate As Date, ByVal GetBoBizDate As Date, ByVal qFundCode As String) As DsProUTFFo.fn_UTFSetProcessAccDateDataTable Implements IRadarUTFService.GetUTFSetProcessAccDate

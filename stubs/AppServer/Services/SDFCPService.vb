@@ -137,7 +137,8 @@ Namespace Services
         End Function
 
         Public Function GetAgentAccountHist(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentAccountHist
-            Return Filtered(Table("GetAgentAccountHist").Clone())
+            ' The agent's account history of the close dates from the first date to the second.
+            Return FilteredBetween(Table("GetAgentAccountHist").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode)
         End Function
 
         Public Function GetAgentAssetClassByAgentView(ByVal Code As String) As DsProAgyBo.spGetAgentAssetClassByAgentDataTable Implements ISDFCPService.GetAgentAssetClassByAgentView
@@ -173,11 +174,11 @@ Namespace Services
         End Function
 
         Public Function GetAgentAttributeByAttributeCodeNAttribute(ByVal AttributeCode As String, ByVal Attribute As String) As DsProAgyBo._AgentAttributeSdfDataTable Implements ISDFCPService.GetAgentAttributeByAttributeCodeNAttribute
-            Return Filtered(New DsProAgyBo._AgentAttributeSdfDataTable)
+            Return Filtered(New DsProAgyBo._AgentAttributeSdfDataTable, "AgentAttributeCode", If(AttributeCode, ""), "AgentAttribute", If(Attribute, ""))
         End Function
 
         Public Function GetAgentAttributeCodeByAttributeCode(ByVal AttriCode As String) As DsProAgyBo._AgentAttributeCodeSdfDataTable Implements ISDFCPService.GetAgentAttributeCodeByAttributeCode
-            Return Filtered(New DsProAgyBo._AgentAttributeCodeSdfDataTable)
+            Return Filtered(New DsProAgyBo._AgentAttributeCodeSdfDataTable, "AgentAttributeCode", If(AttriCode, ""))
         End Function
 
         Public Function GetAgentComCategoryDetails(ByVal AgentCommCat As String, ByVal AgencyCode As String) As DsProAgyBo._AgentComCategorySdfDataTable Implements ISDFCPService.GetAgentComCategoryDetails
@@ -227,11 +228,15 @@ Namespace Services
         End Function
 
         Public Function GetAgentOverrideByAgentNPaymentDetails(ByVal AgentCode As String, ByVal PaymentFlag As Integer, ByVal PaymentID As String, ByVal Currency As String, ByVal ExternalFlag As Integer, ByVal CommAssetClass As String, ByVal EvetnID As Boolean, ByVal EventID As String) As DataTable Implements ISDFCPService.GetAgentOverrideByAgentNPaymentDetails
-            Return Filtered(Table("_AgentOverrideHistory").Clone())
+            ' The agent's overrides in the currency and commission asset class (%% for all): paid (1) or
+            ' unpaid (0) ones (-1 for both), a paid one of the payment given; in event mode, those of the event.
+            Return Filtered(Table("_AgentOverrideHistory").Clone(), "qAgentCode", AgentCode, "PaymentFlag", If(PaymentFlag < 0, Nothing, CObj(PaymentFlag)), "PaymentID", If(PaymentFlag = 1, KeyOrAll(PaymentID), Nothing),
+                            "qCurrencyCode", KeyOrAll(Currency), "BusinessType", If(ExternalFlag < 0, Nothing, CObj(ExternalFlag)), "qCommAssetClass", KeyOrAll(CommAssetClass), "qEventTrxID", If(EvetnID, EventID, Nothing))
         End Function
 
         Public Function GetAgentOverrideHist(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentOverrideHist
-            Return Filtered(Table("_AgentOverrideHistory").Clone())
+            ' The agent's overrides of the close dates from the first date to the second.
+            Return FilteredBetween(Table("_AgentOverrideHistory").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode)
         End Function
 
         Public Function GetAgentPaymentTran(ByVal AgentCode As String, ByVal PayDate As Date) As DsProAgyBo._AgentPaymentTrnDataTable Implements ISDFCPService.GetAgentPaymentTran
@@ -239,7 +244,12 @@ Namespace Services
         End Function
 
         Public Function GetAgentPaymentTranView(ByVal EAgentCode As String, ByVal EPaymentDate As Date) As DsProAgyBo.pvGetAgentPaymentTrnDataDataTable Implements ISDFCPService.GetAgentPaymentTranView
-            Return FilteredFrom("_AgentPaymentTrn", New DsProAgyBo.pvGetAgentPaymentTrnDataDataTable)
+            ' The agent's payments (%% for every agent) paid on the date.
+            Dim result As New DsProAgyBo.pvGetAgentPaymentTrnDataDataTable
+            result.TableName = "_AgentPaymentTrn"
+            FilteredBetween(result, "PaymentDate", EPaymentDate, EPaymentDate, "qAgentCode", EAgentCode)
+            result.TableName = "pvGetAgentPaymentTrnData"
+            Return result
         End Function
 
         Public Function GetAgentProductByAgent(ByVal Code As String) As DsProAgyBo._AgentAssetClassSdfDataTable Implements ISDFCPService.GetAgentProductByAgent
@@ -247,11 +257,13 @@ Namespace Services
         End Function
 
         Public Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentTrailereHst
-            Return Filtered(Table("GetAgentTrailereHst").Clone())
+            ' The agent's trailer fees (commission asset class TRF) of the close dates from the first date to the second.
+            Return FilteredBetween(Table("GetAgentTrailereHst").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", arg3)
         End Function
 
         Public Function GetAgentTransaction(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentTransaction
-            Return Filtered(Table("GetAgentTransaction").Clone())
+            ' The agent's transactions of the close dates from the first date to the second.
+            Return FilteredBetween(Table("GetAgentTransaction").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode)
         End Function
 
         Public Function GetAgentTransactionDetails(ByVal qEventTrxID As String) As DsProAgyBo.sp_GetAgentListing_TranDetailsDataTable Implements ISDFCPService.GetAgentTransactionDetails
@@ -263,7 +275,8 @@ Namespace Services
         End Function
 
         Public Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentWrapFee
-            Return Filtered(Table("GetAgentWrapFee").Clone())
+            ' The agent's wrap (WRF) or management (MNG) fees of the close dates from the first date to the second.
+            Return FilteredBetween(Table("GetAgentWrapFee").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", arg3)
         End Function
 
         Public Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetAllProcessSequecebyRootScript
@@ -350,7 +363,8 @@ Namespace Services
         End Function
 
         Public Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetLodgement
-            Return Filtered(Table("GetLodgement").Clone())
+            ' The agent's lodgement commissions (LOD) of the close dates from the first date to the second.
+            Return FilteredBetween(Table("GetLodgement").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", arg3)
         End Function
 
         Public Function GetMasterAgentHst(ByVal HistoryDate As Date, ByVal AgentCode As String, ByVal SubAgentCode As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterHstDataTable Implements ISDFCPService.GetMasterAgentHst
