@@ -594,7 +594,7 @@ Public Class ScreensOfPiece8Tests
         Assert.Equal(Convert.ToString(legs(0)("qUTFGroupID")), Convert.ToString(legs(1)("qUTFGroupID")))
 
         ' Its Cancel cancels the two legs of the switch chosen and no other UTF trade.
-        Dim others = Function() StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) <> fund).Select(Function(r) r("qUTFTrnID") & "/" & r("Uploaded")).ToArray()
+        Dim others = Function() StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) <> fund).Select(Function(r) Convert.ToString(r("qUTFTrnID")) & "/" & Convert.ToString(r("Uploaded"))).ToArray()
         Dim before As String() = others()
         Dim ucCancel As New UcUTFFundSwitch
         Tab(ucCancel, "Fund Switch Screen", Sub()
@@ -757,6 +757,7 @@ Public Class ScreensOfPiece8Tests
                                           Assert.Equal(New String() {"Upfront Commission", "Trailer Fee"}, ListedIn(grid, "CommType").ToArray())
                                           ' The payments made on 2 January 2026 (every agent's): AGT01's APY0001, whose
                                           ' details are the overrides it paid (OVR0001).
+                                          Find(Of DevExpress.XtraTab.XtraTabControl)(ucTemp, "xtcAgentPayment").SelectedTabPage = Find(Of DevExpress.XtraTab.XtraTabPage)(ucTemp, "xtpAgentListing")
                                           Find(Of DateEdit)(ucTemp, "dtpEPaymentDate").EditValue = New Date(2026, 1, 2)
                                           Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "cmbEAgentCode").SetMyValue("ALL")
                                           Press(ucTemp, "BtnEList")
