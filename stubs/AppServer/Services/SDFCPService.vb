@@ -228,8 +228,9 @@ Namespace Services
         End Function
 
         Public Function GetAgentOverrideByAgentNPaymentDetails(ByVal AgentCode As String, ByVal PaymentFlag As Integer, ByVal PaymentID As String, ByVal Currency As String, ByVal ExternalFlag As Integer, ByVal CommAssetClass As String, ByVal EvetnID As Boolean, ByVal EventID As String) As DataTable Implements ISDFCPService.GetAgentOverrideByAgentNPaymentDetails
-            ' The agent's overrides in the currency and commission asset class (%% for all): paid (1) or
-            ' unpaid (0) ones (-1 for both), a paid one of the payment given; in event mode, those of the event.
+            ' The agent's overrides in the currency, business type (ExternalFlag, -1 for all) and commission
+            ' asset class (%% for all): paid (1) or unpaid (0) ones (-1 for both), a paid one of the payment
+            ' given; in event mode, those of the event.
             Return Filtered(Table("_AgentOverrideHistory").Clone(), "qAgentCode", AgentCode, "PaymentFlag", If(PaymentFlag < 0, Nothing, CObj(PaymentFlag)), "PaymentID", If(PaymentFlag = 1, KeyOrAll(PaymentID), Nothing),
                             "qCurrencyCode", KeyOrAll(Currency), "BusinessType", If(ExternalFlag < 0, Nothing, CObj(ExternalFlag)), "qCommAssetClass", KeyOrAll(CommAssetClass), "qEventTrxID", If(EvetnID, EventID, Nothing))
         End Function
