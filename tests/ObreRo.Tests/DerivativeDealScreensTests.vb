@@ -95,7 +95,7 @@ Public Class DerivativeDealScreensTests
 
     ' PORTFOLIO > Trade Matching: Refresh lists each CTM broker with trades of the trade day (ours, or
     ' allocations CTM sent) with its state (allocations matched, waiting at CTM, or none) and counts
-    ' the fund codes CTM sent that map to no fund; a CTM broker with no trade that day (DDSBRK2 until
+    ' the fund codes CTM sent that map to no fund (one sent here); a CTM broker with no trade that day (DDSBRK2 until
     ' it deals) and a broker not on CTM are not listed. CTM Report opens the report viewer
     ' (FormRRDxReportViewer) on the matched trades.
     <Fact>
@@ -109,6 +109,9 @@ Public Class DerivativeDealScreensTests
                                               Find(Of DevExpress.XtraEditors.DateEdit)(uc, "DtTradeDate").DateTime = New Date(2026, 12, 1)
                                               Press(uc, "BtnRefresh")
                                               before = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "GridBroker"), "qCPCode")
+                                              ' an allocation CTM sends for a fund code mapped to no fund
+                                              AppServer.Store.Insert("CTMPositionTrn", "BrokerBIC", "DDSSMYKL", "ClientBIC", "FDRXMYKL", "TradeDate", New Date(2026, 12, 1), "SettleDate", New Date(2026, 12, 3), "Cycle", 0, "qFundCode", trade,
+                                                                     "qStockCode", "MAYBANK MK", "qTrnCode", "SP", "DealPrice", 10.5, "AllocationQuantity", 500, "SettCurrency", "MYR")
                                               AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", trade, "qOrderID", trade, "qCPCode", "DDSBRK2", "qFundCode", "FUND04", "qStockCode", "1155", "qTrnCode", "SP",
                                                                      "TradeDate", New Date(2026, 12, 1), "OrderQty", 1000, "OrderPrice", 9.5, "ExchgRateSF", 1)
                                               Press(uc, "BtnRefresh")
@@ -122,6 +125,7 @@ Public Class DerivativeDealScreensTests
                                           End Sub)
         Finally
             AppServer.Store.Delete("FoEqtPositionTrn", "qStkTrnID", trade)
+            AppServer.Store.Delete("CTMPositionTrn", "qFundCode", trade)
         End Try
         Assert.Equal({"DDSBRK1", "DDSBRK3"}, before.Where(Function(cp) cp.StartsWith("DDSBRK")).OrderBy(Function(cp) cp).ToArray())
         Dim stateOf = Function(cp As String) CStr(brokers.Select("qCPCode = '" & cp & "'")(0)("Status"))
