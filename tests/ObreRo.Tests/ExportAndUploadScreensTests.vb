@@ -66,25 +66,35 @@ Public Class ExportAndUploadScreensTests
 
     ' CASH > Working > Cash Projection Summary, Load: the pivot adds up each fund's cash flows per category
     ' and settlement date, as running totals along the dates while Cumulative is ticked, day by day once
-    ' it is not.
+    ' it is not. It projects the ringgit (local) flows from the business date on: FUND01's of January is
+    ' not listed, and the foreign currency choice lists none of them.
     <Fact>
     Public Sub CashProjectionSummaryAddsUpTheFlowsPerDateCumulativeOrNot()
         SignIn()
+        Dim days As String() = FlowDays()
         Dim UC As New UCRCCashProjectionSummary
+        Dim funds As String() = Nothing
         Dim cumulative As String() = Nothing
         Dim redemption As String() = Nothing
         Dim daily As String() = Nothing
+        Dim foreign As String() = Nothing
         Tab(UC, "Cash Flow Projection",
             Sub()
                 Press(UC, "btnLoad")
-                cumulative = PivotCells(UC, "FUND04", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
-                redemption = PivotCells(UC, "FUND04", "Redemption", "2026-03-02", "2026-03-03", "2026-03-04")
+                funds = PivotFunds(UC)
+                cumulative = PivotCells(UC, "FUND04", "Placement", days)
+                redemption = PivotCells(UC, "FUND04", "Redemption", days)
                 Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
-                daily = PivotCells(UC, "FUND04", "Placement", "2026-03-02", "2026-03-03", "2026-03-04")
+                daily = PivotCells(UC, "FUND04", "Placement", days)
+                Find(Of DevExpress.XtraEditors.ComboBoxEdit)(UC, "cmdForeign").EditValue = UC.strCmdForeignItem1
+                Press(UC, "btnLoad")
+                foreign = PivotFunds(UC)
             End Sub)
+        Assert.Equal({"FUND02", "FUND04"}, funds)
         Assert.Equal({"100", "75", "100"}, cumulative)
         Assert.Equal({"", "-10", "-10"}, redemption)
         Assert.Equal({"100", "-25", "25"}, daily)
+        Assert.Empty(foreign)
     End Sub
 
     ' CASH > Working > Cash Projection Summary, a cell double-clicked: refused while Cumulative is ticked;
@@ -92,17 +102,18 @@ Public Class ExportAndUploadScreensTests
     <Fact>
     Public Sub CashProjectionSummaryDrillsDownToTheCellsFundAndDate()
         SignIn()
+        Dim days As String() = FlowDays()
         Dim UC As New UCRCCashProjectionSummary
         Dim daily As String() = Nothing
         Dim drilled As DataTable = Nothing
         Tab(UC, "Cash Flow Projection",
             Sub()
                 Press(UC, "btnLoad")
-                DoubleClickPivot(UC, "FUND02", "2026-03-02")
+                DoubleClickPivot(UC, "FUND02", days(0))
                 Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
-                daily = PivotCells(UC, "FUND02", "Placement", "2026-03-02", "2026-03-03")
+                daily = PivotCells(UC, "FUND02", "Placement", days(0), days(1))
                 WhenShown(Of FormRCCashProjectionDrillDown)(Sub(f) drilled = CType(Find(Of GridControl)(f, "GridControl1").DataSource, DataTable))
-                DoubleClickPivot(UC, "FUND02", "2026-03-02")
+                DoubleClickPivot(UC, "FUND02", days(0))
             End Sub)
         Assert.Equal({"To show details, you must uncheck Cumalative Running Total."}, Messages.ToArray())
         Assert.Equal({"380", "80"}, daily)
@@ -114,6 +125,7 @@ Public Class ExportAndUploadScreensTests
     <Fact>
     Public Sub CashProjectionSummaryExportsThePivotToTheNamedWorkbook()
         SignIn()
+        Dim days As String() = FlowDays()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "h7-" & Guid.NewGuid().ToString("N") & ".xlsx")
         Dim UC As New UCRCCashProjectionSummary
         Tab(UC, "Cash Flow Projection",
@@ -128,7 +140,7 @@ Public Class ExportAndUploadScreensTests
             Dim header = sheet.Row(1).CellsUsed().Select(Function(c) c.GetString()).ToList()
             Assert.Equal({"Fund Name", "Fund Code", "Stock Currency", "Category"}, header.Take(4).ToArray())
             Dim placement = sheet.RowsUsed().Single(Function(r) r.Cell(2).GetString() = "FUND04" AndAlso r.Cell(4).GetString() = "Placement")
-            Dim lastDate As Integer = header.IndexOf(header.Last(Function(h) h.StartsWith("2026-03-04"))) + 1
+            Dim lastDate As Integer = header.IndexOf(header.Last(Function(h) h.StartsWith(days(2)))) + 1
             Assert.Equal(100.0, placement.Cell(lastDate - 2).GetDouble())
             Assert.Equal(75.0, placement.Cell(lastDate - 1).GetDouble())
             Assert.Equal(100.0, placement.Cell(lastDate).GetDouble())
@@ -236,6 +248,32 @@ Public Class ExportAndUploadScreensTests
         Dim shown As DataTable = CType(Find(Of DevExpress.XtraPivotGrid.PivotGridControl)(root, "PivotGridControl1").Controls.OfType(Of DataGridView)().First().DataSource, DataTable)
         Dim row As DataRow = shown.Rows.Cast(Of DataRow).Single(Function(r) Convert.ToString(r("Fund Code")) = fundCode AndAlso Convert.ToString(r("Category")) = category)
         Return dates.Select(Function(d) Convert.ToString(row(shown.Columns.Cast(Of DataColumn).Single(Function(c) c.ColumnName.StartsWith(d))))).ToArray()
+    End Function
+
+    ''' <summary>The funds the pivot lists.</summary>
+    Private Shared Function PivotFunds(ByVal root As Control) As String()
+        Dim shown As DataTable = CType(Find(Of DevExpress.XtraPivotGrid.PivotGridControl)(root, "PivotGridControl1").Controls.OfType(Of DataGridView)().First().DataSource, DataTable)
+        Return shown.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("Fund Code"))).Distinct().OrderBy(Function(f) f).ToArray()
+    End Function
+
+    Private Shared m_FlowDays As String()
+
+    ''' <summary>
+    ''' The sample's projected flows of FUND02 and FUND04 settle on 2, 3 and 4 March 2026; the summary projects
+    ''' from the business date on, so they are moved (once a run) to the first three working days after it.
+    ''' Answers those days as the pivot heads them.
+    ''' </summary>
+    Private Shared Function FlowDays() As String()
+        If m_FlowDays Is Nothing Then
+            Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+            Dim sample As Date() = {New Date(2026, 3, 2), New Date(2026, 3, 3), New Date(2026, 3, 4)}
+            For Each flow As DataRow In AppServer.Store.Table("sp_GenCashProjection").Select("qFundCode IN ('FUND02', 'FUND04')")
+                Dim n As Integer = Array.IndexOf(sample, CDate(AppServer.Store.ToType(flow("SetDate"), GetType(Date))))
+                If n >= 0 Then flow("SetDate") = AppServer.Store.Text(AppServer.Calendar.AddWorkDays(bizDate, n + 1))
+            Next
+            m_FlowDays = {1, 2, 3}.Select(Function(n) AppServer.Calendar.AddWorkDays(bizDate, n).ToString("yyyy-MM-dd")).ToArray()
+        End If
+        Return m_FlowDays
     End Function
 
     ''' <summary>Double-clicks the pivot's cell of the fund's row and the date's column, as the user does.</summary>

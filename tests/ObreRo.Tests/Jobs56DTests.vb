@@ -10,9 +10,9 @@ Public Class Jobs56DTests
     End Function
 
     ' PORTFOLIO > Cash > Withdrawal Process, Withdrawal Process tab: batch WDB0001 is listed waiting final
-    ' upload, on the dates its fees were generated; the Final Process Form of a batch (a copy of WDB0001's
-    ' rows, so the sample batch stays as it is) lists its withdrawals, and Upload completes them with the
-    ' payment figures worked out.
+    ' upload, with its funds' names (their FundDesc), on the dates its fees were generated; the Final Process
+    ' Form of a batch (a copy of WDB0001's rows, so the sample batch stays as it is) lists its withdrawals, and
+    ' Upload completes them with the payment figures worked out.
     <Fact>
     Public Sub WithdrawalBatchIsListedAndProcessed()
         SignIn()
@@ -35,7 +35,7 @@ Public Class Jobs56DTests
                     Find(Of DevExpress.XtraTab.XtraTabControl)(UC, "XtraTabControl1").SelectedTabPage = Find(Of DevExpress.XtraTab.XtraTabPage)(UC, "XtraTabPage2")
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbEnquiryBatch").SetMyValue("WDB0001")
                     Dim view As Views.Grid.GridView = ViewOf(UC, "gcCapital")
-                    listed = Enumerable.Range(0, view.RowCount).Select(Function(i) CStr(view.GetRowCellValue(i, "qFundCode") & " " & view.GetRowCellValue(i, "Status") & " " & CDate(view.GetRowCellValue(i, "ProcessDate")).ToString("yyyy-MM-dd"))).ToArray()
+                    listed = Enumerable.Range(0, view.RowCount).Select(Function(i) CStr(view.GetRowCellValue(i, "qFundCode") & " " & view.GetRowCellValue(i, "FundName") & " " & view.GetRowCellValue(i, "Status") & " " & CDate(view.GetRowCellValue(i, "ProcessDate")).ToString("yyyy-MM-dd"))).ToArray()
 
                     WhenShown(Of FormCYDATRAWithdrawalProcess)(Sub(f)
                                                                    Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbSettCurr").SetMyValue("MYR")
@@ -48,7 +48,7 @@ Public Class Jobs56DTests
                     Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbEnquiryBatch").SetMyValue(batch)
                     Press(UC, "btnUploadFinalResult")
                 End Sub)
-        Assert.Equal({"FUND01 Waiting Final Upload 2026-12-07", "FUND02 Waiting Final Upload 2026-12-08"}, listed)
+        Assert.Equal({"FUND01 Growth Equity Fund Waiting Final Upload 2026-12-07", "FUND02 Fixed Income Fund Waiting Final Upload 2026-12-08"}, listed)
         Assert.Equal({"FUND01", "FUND02"}, inForm)
         Assert.Contains("Done!", Messages)
         Dim processed As DataRow() = store.Select("qBatchID = '" & batch & "'", "qFundCode")

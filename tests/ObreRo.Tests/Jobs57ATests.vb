@@ -8,14 +8,14 @@ Public Class Jobs57ATests
         Return prefix & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpperInvariant()
     End Function
 
-    ' Opens the fund view of the product for GRP01 and answers the holdings grid's table and the
-    ' asset classes listed.
-    Private Shared Function FundView(ByVal productType As String, ByVal title As String, Optional ByRef classes As List(Of String) = Nothing) As DataTable
+    ' Opens the fund view of the product for the fund group (GRP01 unless told) and answers the holdings
+    ' grid's table and the asset classes listed.
+    Private Shared Function FundView(ByVal productType As String, ByVal title As String, Optional ByRef classes As List(Of String) = Nothing, Optional ByVal fundGroup As String = "GRP01") As DataTable
         Dim screen As New ObreRo.UcRPFundView
         screen.Set_ProductType(productType)
         Dim rows As DataTable = Nothing, listed As List(Of String) = Nothing
         OpenTab(screen, title, Sub()
-                                   Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbFundGrpCode").SetMyValue("GRP01")
+                                   Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbFundGrpCode").SetMyValue(fundGroup)
                                    rows = CType(Find(Of GridControl)(screen, "GridStock").DataSource, DataTable)
                                    listed = ListedIn(Find(Of GridControl)(screen, "GridAssetClass"), "AssetClass")
                                End Sub)
@@ -83,7 +83,9 @@ Public Class Jobs57ATests
     End Sub
 
     ' CASH > Order Fund View: a placement of the group's funds is listed with its deposit's name,
-    ' currency and asset class (FDP*MYR*CPP5), at its cost and its rate as a percentage.
+    ' currency and asset class (FDP*MYR*CPP5), at its cost and its rate as a percentage. A placement in
+    ' another currency is valued at the stored rate: FUND02's USD 20,000 (1 MYR = 0.8 USD) at 25,000, and
+    ' GRP02's FUND03 (a USD fund) MYR 30,000 (1 USD = 1.25 MYR) at 24,000.
     <Fact>
     Public Sub CashFundViewListsAPlacementWithItsDeposit()
         SignIn()
@@ -104,6 +106,9 @@ Public Class Jobs57ATests
         Assert.Equal(250000.0, CDbl(placed("MarketValueFC")))
         Assert.Equal(3.75, CDbl(placed("PurchaseYTM")), 6)
         Assert.Equal(New Date(2027, 5, 17), CDate(placed("MaturityDate")))
+        Assert.Equal(25000.0, CDbl(Assert.Single(rows.Select("qMasterID = 'CSH260103001'"))("MarketValueFC")))
+        Dim other As DataRow = Assert.Single(FundView("CSH", "Cash-Fund View", Nothing, "GRP02").Select("qMasterID = 'CSH260104001'"))
+        Assert.Equal({30000.0, 24000.0}, {CDbl(other("UnitFaceValue")), CDbl(other("MarketValueFC"))})
     End Sub
 
     ' DERIVATIVE > Fund View: the group's currency forward and linked note orders are listed with their

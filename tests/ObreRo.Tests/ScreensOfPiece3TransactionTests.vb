@@ -302,6 +302,16 @@ Public Class ScreensOfPiece3TransactionTests
                                         Assert.Equal(bizDate.Date, CDate(uplifted("MaturityDate")).Date)
                                         ' Listed again, the uplifted repo is gone.
                                         Assert.Equal(New String() {"RPH19C02"}, ListedIn(grid, "qMasterID").ToArray())
+                                        ' The upliftments to reverse are the fund's of the date: FUND02's repo, none of FUND01's.
+                                        Dim reversible As List(Of String) = Nothing
+                                        WhenShown(Of FormRPReversePreMatureList)(Sub(f)
+                                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND02")
+                                                                                     reversible = ListedIn(Find(Of GridControl)(f, "GridControl1"), "qMasterID")
+                                                                                     Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCode").SetMyValue("FUND01")
+                                                                                 End Sub)
+                                        Press(oUC, "btnReverseUpliftment")
+                                        Assert.Equal(New String() {"RPH19C01"}, reversible.ToArray())
+                                        Assert.Contains(MYLanguage.Str_NoDataFound, Messages)
                                     End Sub)
     End Sub
 

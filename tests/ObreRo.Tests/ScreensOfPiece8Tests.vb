@@ -263,16 +263,17 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcRCCashPoolFund
         Tab(ucTemp, "Cash Pool Fund", Sub()
                                           Press(ucTemp, "btnLoad")
-                                          ' First pool fund FUND01 (price 1.25, MYR): its two MYR components hold
-                                          ' 10,000 + 5,000 - 2,000 and 20,000 + 0 - 4,000 of cash.
+                                          ' First pool fund FUND01 (price 1.25, MYR): its two components, FUND01 and
+                                          ' FUND04, hold 10,000 + 5,000 - 2,000 and 40,000 + 3,000 - 500 of ringgit cash.
                                           Assert.Equal("FUND01", Find(Of Control)(ucTemp, "lcFundCode").Text)
-                                          Assert.Equal("29,000.00", Find(Of Control)(ucTemp, "lcCashAvailable").Text)
-                                          Assert.Equal("23,200.0000", Find(Of Control)(ucTemp, "lcUnit").Text)
+                                          Assert.Equal({"FUND01", "FUND04"}, ListedIn(Find(Of GridControl)(ucTemp, "gcFund"), "qFundCode").ToArray())
+                                          Assert.Equal("55,500.00", Find(Of Control)(ucTemp, "lcCashAvailable").Text)
+                                          Assert.Equal("44,400.0000", Find(Of Control)(ucTemp, "lcUnit").Text)
                                           Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of GridControl)(ucTemp, "gcFund").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                           ' Buying 100 units costs 125.00; the totals are counted again.
                                           view.SetRowCellValue(0, "Unit", 100D)
                                           Assert.Equal(125D, CDec(view.GetRowCellValue(0, "Amount")))
-                                          Assert.Equal("12,900.0000", Find(Of Control)(ucTemp, "lcUnit").Text)
+                                          Assert.Equal("34,100.0000", Find(Of Control)(ucTemp, "lcUnit").Text)
                                           ' Selling 100 units (125.00) against a holding of 2.00 is refused and cut to the holding.
                                           view.SetRowCellValue(1, "Unit", -100D)
                                           Assert.Contains("Cannot sell more than Holding!", Messages)
@@ -281,6 +282,10 @@ Public Class ScreensOfPiece8Tests
                                           Answers.Enqueue(DialogResult.OK)
                                           Press(ucTemp, "btnUpload")
                                           Assert.Contains("Done!", Messages)
+                                          ' The US dollar pool (FUND02's) lists its own component, in dollars.
+                                          CType(Find(Of GridControl)(ucTemp, "gcPoolFund").MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 1
+                                          Assert.Equal("FUND02", Find(Of Control)(ucTemp, "lcFundCode").Text)
+                                          Assert.Equal({"FUND02 USD"}, CType(Find(Of GridControl)(ucTemp, "gcFund").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("qFundCode") & " " & r("qCurrency")).ToArray())
                                       End Sub)
     End Sub
 

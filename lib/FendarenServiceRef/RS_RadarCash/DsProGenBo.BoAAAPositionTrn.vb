@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of BoAAAPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionTrn", "MaturityDate", GetType(DateTime), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "TradeDate", GetType(DateTime), "TranYTM", GetType(Int32), "UnitFaceValue", GetType(Decimal))
+                MyBase.New("BoAAAPositionTrn", "MaturityDate", GetType(DateTime), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "TradeDate", GetType(DateTime), "TranYTM", GetType(Double), "UnitFaceValue", GetType(Decimal))
             End Sub
 
             Public Function NewBoAAAPositionTrnRow() As BoAAAPositionTrnRow
@@ -75,11 +75,11 @@ Namespace RS_RadarCash
                 End Set
             End Property
 
-            Public Property TranYTM As Integer
+            Public Property TranYTM As Double
                 Get
-                    Return GetValue(Of Integer)("TranYTM")
+                    Return GetValue(Of Double)("TranYTM")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Double)
                     Me("TranYTM") = value
                 End Set
             End Property

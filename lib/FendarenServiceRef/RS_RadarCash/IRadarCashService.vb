@@ -38,7 +38,7 @@ Namespace RS_RadarCash
         <OperationContract()>
         Function GetCashProjectionSummary(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable
         <OperationContract()>
-        Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DataTable
+        Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable
         <OperationContract()>
         Function GetCashProjectionSummaryTotalSumSameDate(ByVal arg0 As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable
         <OperationContract()>

@@ -76,7 +76,7 @@ Namespace RS_RadarCash
             Return Channel.GetCashProjectionSummary(FundCode, PosDate, PosEndDate, CmdForeignIndex)
         End Function
 
-        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
+        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
             Return Channel.GetCashProjectionSummaryByTodaySettFlag(v, bizDate, bizDate2, arg3, v2)
         End Function
 

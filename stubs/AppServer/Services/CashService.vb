@@ -227,7 +227,11 @@ Namespace Services
         End Function
 
         Public Function GetUpliftmentListing(ByVal FundCode As String, ByVal dePreMatureDate As Date, ByVal dePreMatureDate2 As Date) As DataTable Implements ICashService.GetUpliftmentListing
-            Return Filtered(Table("FoCshPositionTrn").Clone())
+            ' The fund's placements (v_BoAAAPositionMstHst) maturing on the date asked or the business day before
+            ' it, as an upliftment (UpliftMM) brings a placement's maturity to its upliftment date; each with the
+            ' master ID ReverseUpliftment takes.
+            Dim fromDate As Date = If(dePreMatureDate2 < dePreMatureDate, dePreMatureDate2, dePreMatureDate)
+            Return RowsWhere(Table("v_BoAAAPositionMstHst").Clone(), Function(r) Matches(r, {"qFundCode", AllOr(FundCode)}) AndAlso InRange(r, "MaturityDate", fromDate, dePreMatureDate))
         End Function
 
         Public Function ListCashReservationTrn(ByVal FundCode As String, ByVal ReserveDate As Date) As DataTable Implements ICashService.ListCashReservationTrn

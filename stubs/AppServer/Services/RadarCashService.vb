@@ -72,7 +72,8 @@ Namespace Services
         End Sub
 
         Public Function Get_FoCshBankDetailByFund_Currency(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements IRadarCashService.Get_FoCshBankDetailByFund_Currency
-            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable)
+            ' The cash flow details saved for the fund(s) ("%%" every fund) and currency.
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", Currency)
         End Function
 
         Public Function GetAllPlacementExceptCbyFundGrpCode(ByVal FundGrpCode As String) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetAllPlacementExceptCbyFundGrpCode
@@ -94,7 +95,8 @@ Namespace Services
         End Function
 
         Public Function GetCashFlowBySettlementLegFlagCurr(ByVal arg0 As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCashFlowBySettlementLegFlagCurr
-            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable)
+            ' The cash flows of the settlement leg flag asked (the bank details ask -2, the unsettled ones) in the currency.
+            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "SettlementLegFlag", arg0, "StockCurrency", Currency)
         End Function
 
         Public Function GetCashLimitEngine(ByVal BreachDT As DsProCshFo.BreachDTDataTable, ByVal EditMode As Boolean) As DataTable Implements IRadarCashService.GetCashLimitEngine
@@ -115,7 +117,9 @@ Namespace Services
         End Function
 
         Public Function GetCashPoolFundComponent(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal SectionPF As Integer, ByVal arg6 As Integer, ByVal PCR As String, ByVal QFND As String) As DsProCshFo.sp_GenCashPoolFundComponentDataTable Implements IRadarCashService.GetCashPoolFundComponent
-            Return Filtered(New DsProCshFo.sp_GenCashPoolFundComponentDataTable, "qCurrency", If(String.IsNullOrEmpty(PCR), Nothing, PCR))
+            ' The component funds of the pool sent, in the pool's currency: each stored component names the fund
+            ' of the pool it is in (qPoolFundCode), the fund the screen sends with the pool's section number.
+            Return Filtered(New DsProCshFo.sp_GenCashPoolFundComponentDataTable, "qCurrency", If(String.IsNullOrEmpty(PCR), Nothing, PCR), "qPoolFundCode", If(QFND, ""))
         End Function
 
         Public Function GetCashProjection(ByVal Adtdate As Date, ByVal FundCode As String, ByVal CycleID As Integer) As DsProCshFo.sp_GenCashProjectionDataTable Implements IRadarCashService.GetCashProjection
@@ -124,19 +128,35 @@ Namespace Services
         End Function
 
         Public Function GetCashProjectionSummary(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummary
-            Return Filtered(Table("sp_GenCashProjection").Clone())
+            Return ProjectedFlows(FundCode, PosDate, PosEndDate, CmdForeignIndex)
         End Function
 
-        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
-            Return Filtered(Table("sp_GenCashProjectionSummaryTodaySettFlag").Clone())
+        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
+            ' The fund's projected flows in the currency asked settling between the dates, each with its category and sum.
+            Dim result As New DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable
+            For Each flow As DataRow In ProjectedFlows(v, bizDate, bizDate2, Nothing).Select()
+                If Same(flow("StockCurrency"), If(v2, "")) Then result.Rows.Add(flow("Category"), Text(flow("TotalSum")), flow("qFundCode"))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCashProjectionSummaryTotalSumSameDate(ByVal arg0 As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummaryTotalSumSameDate
-            Return Filtered(Table("sp_GenCashProjection").Clone())
+            Return ProjectedFlows(arg0, D1, D3, FXindicator)
         End Function
 
         Public Function GetCashProjectionSummarywithGLBankBalance(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummarywithGLBankBalance
-            Return Filtered(Table("sp_GenCashProjection").Clone())
+            Return ProjectedFlows(FundCode, PosDate, PosEndDate, CmdForeignIndex)
+        End Function
+
+        ''' <summary>
+        ''' The projected cash flows (sp_GenCashProjection) of the fund ("%%" every fund) settling from one date to
+        ''' the other; of the company's global currency (local, 0) or of the others (foreign, 1) where that is asked.
+        ''' </summary>
+        Private Function ProjectedFlows(ByVal fundCode As String, ByVal fromDate As Date, ByVal toDate As Date, ByVal foreignIndex As Integer?) As DataTable
+            Dim globalCurrency As String = Setting("GlobalCurrency")
+            Return RowsWhere(Table("sp_GenCashProjection").Clone(), Function(r) Matches(r, {"qFundCode", AllOr(fundCode)}) AndAlso InRange(r, "SetDate", fromDate, toDate) AndAlso
+                                 (Not foreignIndex.HasValue OrElse Same(r("StockCurrency"), globalCurrency) = (foreignIndex.Value = 0)))
         End Function
 
         Public Function GetCashTrnListingByFundAndDate(ByVal szFundCode As String, ByVal Trad As Date) As DataTable Implements IRadarCashService.GetCashTrnListingByFundAndDate
@@ -158,7 +178,11 @@ Namespace Services
         End Function
 
         Public Function GetCashTrnListingByFundGrpTradeDate(ByVal StrFundGrp As String, ByVal Trade As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarCashService.GetCashTrnListingByFundGrpTradeDate
-            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable)
+            ' The cash transactions (product type CSH: the row's, else its security's) of the fund group's funds
+            ' (ALLFUNDS every fund) traded on the date.
+            Dim funds As HashSet(Of String) = If(Same(StrFundGrp, "ALLFUNDS"), Nothing, GroupFunds(StrFundGrp))
+            Dim productType = Function(r As DataRow) If(r.Table.Columns.Contains("qProductType") AndAlso Not IsDBNull(r("qProductType")), Text(r("qProductType")), Desc("qProductType", "aaAAASecuritySdf", "qStockCode", r("qStockCode")))
+            Return RowsWhere(New DsProGenBo.BoAAAPositionTrnDataTable, Function(r) (funds Is Nothing OrElse funds.Contains(If(Text(r("qFundCode")), "").Trim())) AndAlso InRange(r, "TradeDate", Trade, Trade) AndAlso Same(productType(r), "CSH"))
         End Function
 
         Public Function GetCshFlowByIDDateFundNType(ByVal arg0 As String, ByVal TBDate As Date, ByVal KeyValue As String, ByVal arg3 As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCshFlowByIDDateFundNType
@@ -166,7 +190,17 @@ Namespace Services
         End Function
 
         Public Function GetCshProposeDealMatureToday(ByVal BizDate As Date, ByVal LazBizDate As Date, ByVal Currency As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarCashService.GetCshProposeDealMatureToday
-            Return Filtered(New DsProGenBo.BoAAAPositionMstHstDataTable)
+            ' The placements maturing today (after the last business date, up to the business date) that a deal is
+            ' proposed for in the currency: each proposed deal (FoCshProposeTrn) names the placement it rolls over
+            ' (qMasterID) and takes its maturity as its value date.
+            Dim result As New DsProGenBo.BoAAAPositionMstHstDataTable
+            For Each deal As DataRow In PlainRows("FoCshProposeTrn", "SettCurrency", If(Currency, "")).Rows
+                Dim master As String = If(Text(deal("qMasterID")), "").Trim()
+                If master = "" OrElse master = "N/A" OrElse Not InRange(deal, "ValueDate", LazBizDate.AddDays(1), BizDate) Then Continue For
+                result.Rows.Add(Nothing, deal("qFundCode"), master)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetDataByFundAndValuedDate(ByVal fundcode As String, ByVal g_CurrentCompanyID As String, ByVal valDate As Date) As DsProCshFo.FoCshProposeTrnDataTable Implements IRadarCashService.GetDataByFundAndValuedDate
@@ -229,7 +263,10 @@ Namespace Services
         End Function
 
         Public Function GetMaxPrintPage() As Integer Implements IRadarCashService.GetMaxPrintPage
-            Return 0
+            ' The highest print page flag a fund is given (0 where none is).
+            Dim funds As DataTable = PlainRows("aaAAAFundSdf")
+            If Not funds.Columns.Contains("PrintPageFlag") Then Return 0
+            Return CInt(funds.Rows.Cast(Of DataRow).Select(Function(f) Num(f("PrintPageFlag"))).DefaultIfEmpty(0).Max())
         End Function
 
         Public Function GetRptCashFlowDetails(ByVal PlaceFlag As String, ByVal FundCode As String, ByVal ProcessingDate As Date, ByVal PrintPageFlag As Integer) As DsProCshFo.sp_RptRCCashFlowDetailsDataTable Implements IRadarCashService.GetRptCashFlowDetails
@@ -237,7 +274,10 @@ Namespace Services
         End Function
 
         Public Function GetRCashSODCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable Implements IRadarCashService.GetRCashSODCashAvailable
-            Return Filtered(New DsProCshFo.sp_GenRCSODCashAvailableDataTable)
+            ' The start-of-day cash available of the fund(s) ("%%" every fund) in the currency asked. A plain
+            ' stand-in as to the date and the flag (1 or 0, as the screens ask): the stored rows are the
+            ' business day's own, which the server works out from its bank and settlement records.
+            Return Filtered(New DsProCshFo.sp_GenRCSODCashAvailableDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", AllOr(GlobalCurrency))
         End Function
 
         Public Function GetRCBankDetails(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal Currency As String) As DsProCshFo.sp_GenRCBankDetailDataTable Implements IRadarCashService.GetRCBankDetails
