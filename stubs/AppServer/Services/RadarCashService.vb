@@ -132,7 +132,8 @@ Namespace Services
         End Function
 
         Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
-            ' The fund's projected flows in the currency asked settling between the dates, each with its category and sum.
+            ' The fund's projected flows in the currency asked settling between the dates, each with its category and
+            ' sum (typed, as the drill-down takes it). The stored flows hold no settlement flag: the flag sent (0) is not applied.
             Dim result As New DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable
             For Each flow As DataRow In ProjectedFlows(v, bizDate, bizDate2, Nothing).Select()
                 If Same(flow("StockCurrency"), If(v2, "")) Then result.Rows.Add(flow("Category"), Text(flow("TotalSum")), flow("qFundCode"))
@@ -146,6 +147,8 @@ Namespace Services
         End Function
 
         Public Function GetCashProjectionSummarywithGLBankBalance(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummarywithGLBankBalance
+            ' A plain stand-in as to the GL bank balance: the server adds each fund's opening balance from its
+            ' general ledger by rules of its own; the fund's projected flows are answered as the summary's.
             Return ProjectedFlows(FundCode, PosDate, PosEndDate, CmdForeignIndex)
         End Function
 
