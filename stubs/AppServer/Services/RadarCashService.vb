@@ -239,7 +239,8 @@ Namespace Services
 
         Public Function GetGlobalLimit(ByVal GetBoBizDate As Date) As DsProCshBo.sp_GenGlobalLimitDataTable Implements IRadarCashService.GetGlobalLimit
             ' Each issuer group's cash placements held on the date (traded on or before it, maturing
-            ' after it): their face value times the placement's exchange rate, summed. The group is the
+            ' after it): their face value in the fund's currency (divided by the placement's exchange rate, the
+            ' fund currency's rate to the deposit's, as the placement screens store it), summed. The group is the
             ' placement's own, else that of its institution's issuer; a placement with none is left out.
             Dim result As New DsProCshBo.sp_GenGlobalLimitDataTable
             Dim held As New Dictionary(Of String, Decimal)(StringComparer.OrdinalIgnoreCase)
@@ -257,7 +258,7 @@ Namespace Services
                 End If
                 If String.IsNullOrEmpty(group) Then Continue For
                 Dim rate As Object = valueOf(placement, "ExchgRateSF", GetType(Decimal))
-                Dim amount As Decimal = CDec(faceValue) * If(IsDBNull(rate) OrElse CDec(rate) = 0D, 1D, CDec(rate))
+                Dim amount As Decimal = CDec(faceValue) / If(IsDBNull(rate) OrElse CDec(rate) = 0D, 1D, CDec(rate))
                 held(group) = If(held.ContainsKey(group), held(group), 0D) + amount
             Next
             For Each group As KeyValuePair(Of String, Decimal) In held
