@@ -348,10 +348,18 @@ Public Class ScreensOfPiece8Tests
         Dim ucTemp As New UcUTFAccountView
         Tab(ucTemp, "Account View Screen", Sub()
                                                Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GCAccListing")
+                                               ' The holdings history closed in the period asked: AV8001's November and December closes, then the December one alone.
+                                               Dim closes = Function(fromDate As Date, toDate As Date) As Integer
+                                                                Find(Of DateTimePicker)(ucTemp, "StartDate").Value = fromDate
+                                                                Find(Of DateTimePicker)(ucTemp, "EndDate").Value = toDate
+                                                                Press(ucTemp, "BtnSearch")
+                                                                Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).First(Function(r) Convert.ToString(r("tagID")) = "AV8001").GetChildRows("BoAAAPositionMstHst").Length
+                                                            End Function
+                                               Assert.Equal(2, closes(#11/1/2026#, #12/31/2026#))
+                                               Assert.Equal(1, closes(#12/31/2026#, #12/31/2026#))
                                                Dim accounts As DataTable = CType(grid.DataSource, DataTable)
                                                Assert.Equal(New String() {"AV8001", "AV8002"}, ListedIn(grid, "tagID").Where(Function(t) t.StartsWith("AV8")).ToArray())
                                                Dim first As DataRow = accounts.Rows.Cast(Of DataRow).First(Function(r) Convert.ToString(r("tagID")) = "AV8001")
-                                               Assert.Equal(2, first.GetChildRows("BoAAAPositionMstHst").Length)
                                                Assert.Equal("Ahmad", Convert.ToString(first.GetChildRows("Client").Single()("Firstname")))
                                                Find(Of Control)(ucTemp, "CmbProductType").Text = "BOND"
                                                Press(ucTemp, "BtnSearch")

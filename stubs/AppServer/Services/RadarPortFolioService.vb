@@ -454,7 +454,13 @@ Namespace Services
         End Function
 
         Public Function GetUnReversedTrnByTradeDateandProductType(ByVal TranDate As Date, ByVal ProductType As String) As DsProGenBo.v_BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetUnReversedTrnByTradeDateandProductType
-            Return ListRows(New DsProGenBo.v_BoAAAPositionTrnDataTable, "qProductType", KeyOrAll(ProductType))
+            ' The transactions of the product type traded that day, less those reversed.
+            Dim result As DsProGenBo.v_BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.v_BoAAAPositionTrnDataTable, "qProductType", KeyOrAll(ProductType))
+            For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
+                If Reversed(row) OrElse Not InRange(row, "TradeDate", TranDate, TranDate) Then row.Delete()
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag(ByVal SettleDate As Date, ByVal ProductType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal BrokerCode As String) As DsProGenBo.pv_BoAAAPositionTrnSelectUnSettleTrnDataTable Implements IRadarPortFolioService.GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag

@@ -777,6 +777,8 @@ Namespace Services
             For Each evt As DataRow In aUTFCorporateEventDataTable.Rows
                 If evt.RowState = DataRowState.Deleted Then Continue For
                 If evt.RowState = DataRowState.Added AndAlso {"N", "L"}.Contains(Text(evt("qUTFDeclareID"))) Then evt("qUTFDeclareID") = NextNo("UTFDEC")
+                ' The screen sends the ratio kind as its radio index and reads it back stored 1-based.
+                If Not IsDBNull(evt("RatioType")) Then evt("RatioType") = CInt(evt("RatioType")) + 1
                 eventID = Text(evt("qUTFDeclareID"))
             Next
             Save(aUTFCorporateEventDataTable)

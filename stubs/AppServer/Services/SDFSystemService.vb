@@ -59,7 +59,8 @@ Namespace Services
         End Function
 
         Public Function GetCorpTransactionLookup(ByVal TranCode As String, ByVal Top As String) As dsSDFSystem.paaAAATransactionSdfCorpLookUpDataTable Implements ISDFSystemService.GetCorpTransactionLookup
-            Return FilteredFrom("aaAAATransactionSdf", New dsSDFSystem.paaAAATransactionSdfCorpLookUpDataTable, "qTrnCode", TranCode)
+            ' The equity corporate event codes (CorpEvt 1) that start with the code typed ("%%" all of them).
+            Return FilteredFrom("aaAAATransactionSdf", New dsSDFSystem.paaAAATransactionSdfCorpLookUpDataTable, "qTrnCode", TranCode & "%", "qProductType", "EQT", "CorpEvt", "1")
         End Function
 
         Public Function GetNotificationByU_ID(ByVal U_ID As String) As dsSDFSystem.aaAAANotificationDataTable Implements ISDFSystemService.GetNotificationByU_ID
@@ -71,11 +72,12 @@ Namespace Services
         End Function
 
         Public Function GetTranCodeByProductType(ByVal arg0 As String) As dsSDFSystem.aaAAATransactionSdfDataTable Implements ISDFSystemService.GetTranCodeByProductType
-            Return Filtered(New dsSDFSystem.aaAAATransactionSdfDataTable)
+            Return Filtered(New dsSDFSystem.aaAAATransactionSdfDataTable, "qProductType", arg0)
         End Function
 
         Public Function GetTransactionCodeDetail(ByVal arg0 As String, ByVal TranCode As String) As DataTable Implements ISDFSystemService.GetTransactionCodeDetail
-            Return Filtered(Table("GetTransactionCodeDetail").Clone(), "qTrnCode", TranCode)
+            ' The transaction code of the product type (aaAAATransactionSdf), with its description.
+            Return Listing("aaAAATransactionSdf", "qProductType", arg0, "qTrnCode", TranCode)
         End Function
 
         Public Sub UpdateaaAAANotification(ByVal dtNotification As dsSDFSystem.aaAAANotificationDataTable) Implements ISDFSystemService.UpdateaaAAANotification

@@ -111,12 +111,56 @@ Namespace Services
         End Sub
 
         Public Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal arg3 As Integer) As DataTable Implements ITransactionService.GetAccountViewListing
-            ' The screen joins three result sets on tagID: 1 the accounts, 2 their holdings history, 3 their clients.
-            Return Listing(CStr(Choose(arg3, "AccountViewAcc", "AccountViewByFundHst", "AccountViewClient")), "qProductType", KeyOrAll(ProdType))
+            ' The screen joins three result sets on tagID: 1 the accounts, 2 their holdings history (the holdings closed
+            ' from Startdate to EndDate), 3 their clients.
+            Dim result As DataTable = Listing(CStr(Choose(arg3, "AccountViewAcc", "AccountViewByFundHst", "AccountViewClient")), "qProductType", KeyOrAll(ProdType))
+            If arg3 = 2 Then
+                For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(Function(r) Not InRange(r, "CloseDate", Startdate, EndDate)).ToArray()
+                    result.Rows.Remove(row)
+                Next
+            End If
+            Return result
         End Function
 
+        ''' <summary>
+        ''' What each holding of the stock (on the day before the ex-date for holding basis 0, else on it, as GenerateCorpEvt
+        ''' takes them) gets from the event: the dividend, the gross dividend and tax exempt dividend in cents a unit
+        ''' (TaxAProceed, TaxExProceed), tax at the tax rate in percent on the taxable part and other charges at their rate
+        ''' in percent on the gross; the units, the holding times the ratio at the exercise price, or (SD) the net dividend
+        ''' reinvested at the reinvestment price, rounded to the unit chosen (1, 0.1, 0.01 or 100; to the nearest, down or
+        ''' up), added to the units and cost held (PrevUFV, PrevCostSC) where the entitlement is in the stock itself.
+        ''' </summary>
         Public Function GetAfterCorpEvtList(ByVal StockCode As String, ByVal EntStockCode As String, ByVal OrgCode As String, ByVal ExDate As Date, ByVal d_ExePrice As Double, ByVal Ratio As Decimal, ByVal DivRate As Double, ByVal TEDivRate As Double, ByVal TaxRate As Double, ByVal RoundingDecPoint As Integer, ByVal RoundingOpt As Integer, ByVal HoldBasis As Integer, ByVal LiveMode As Boolean, ByVal OthFeeRate As Double, ByVal d_ReinvestPrice As Double, ByVal ReinvestmentDate As Date, ByVal AccartualDate As Date, ByVal Curr As String, ByVal ByGrossProceed As Integer) As DataTable Implements ITransactionService.GetAfterCorpEvtList
-            Return Listing("GetAfterCorpEvtList")
+            Dim result As New DataTable("GetAfterCorpEvtList")
+            For Each name As String In {"qFundCode", "qStockCode", "CustCurrency"}
+                result.Columns.Add(name, GetType(String))
+            Next
+            For Each name As String In {"TranUFV", "TranCostSC", "Holding", "CostSC", "CostFC", "PrevUFV", "PrevCostSC", "PrevCostFC", "TaxAProceed", "TaxExProceed", "GrossProceed", "OthCharges", "Tax", "NetProceed", "ExRate", "IncomePur", "LocalHandlingFee", "ForeignHandlingFee", "VAT", "VATF"}
+                result.Columns.Add(name, GetType(Decimal))
+            Next
+            result.Columns.Add("FreezeChecker", GetType(Boolean))
+            Dim entStock As String = If(String.IsNullOrWhiteSpace(EntStockCode), StockCode, EntStockCode)
+            Dim inStock As Boolean = Same(entStock, StockCode)
+            Dim unit As Decimal = CDec(Choose(RoundingDecPoint + 1, 1D, 0.1D, 0.01D, 100D))
+            Dim exRate As Decimal = If(String.IsNullOrWhiteSpace(Curr), 1D, ExchangeRate(Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", StockCode), Curr, ExDate))
+            For Each held As DataRow In HoldingsOn(Calendar.HoldingDate(ExDate, HoldBasis), "qStockCode", StockCode)
+                Dim units As Decimal = CDec(Num(held("UnitFaceValue")))
+                If units <= 0 Then Continue For
+                Dim costSC As Decimal = CDec(Num(held("CostSC")))
+                Dim costFC As Decimal = If(Num(held("ExchgRate")) > 0, Math.Round(costSC / CDec(Num(held("ExchgRate"))), 2), costSC)
+                Dim taxable As Decimal = Math.Round(units * CDec(DivRate) / 100, 2)
+                Dim exempt As Decimal = Math.Round(units * CDec(TEDivRate) / 100, 2)
+                Dim tax As Decimal = Math.Round(taxable * CDec(TaxRate) / 100, 2)
+                Dim others As Decimal = Math.Round((taxable + exempt) * CDec(OthFeeRate) / 100, 2)
+                Dim net As Decimal = taxable + exempt - tax - others
+                Dim reinvest As Boolean = OrgCode = "SD" AndAlso d_ReinvestPrice > 0
+                Dim added As Decimal = Calendar.Round(If(reinvest, net / CDec(d_ReinvestPrice), Math.Round(units * Ratio, 12)) / unit, 0, CInt(Choose(RoundingOpt + 1, 0, 2, 1))) * unit
+                Dim addedCost As Decimal = If(reinvest, net, Math.Round(added * CDec(d_ExePrice), 2))
+                result.Rows.Add(held("qFundCode"), entStock, Curr, added, addedCost, If(inStock, units, 0D) + added, If(inStock, costSC, 0D) + addedCost, If(inStock, costFC, 0D) + addedCost, units, costSC, costFC,
+                                taxable, exempt, taxable + exempt, others, tax, net, exRate, 0D, 0D, 0D, 0D, 0D, False)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Sub GetAMLTransactionMonitoring(ByVal vDate As Date, ByVal vTotalNoOfRecord As Integer) Implements ITransactionService.GetAMLTransactionMonitoring
@@ -181,7 +225,17 @@ Namespace Services
         End Function
 
         Public Function GetEvtDeclareIDLookUp(ByVal EvtDecID As String, ByVal Top As String) As DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable Implements ITransactionService.GetEvtDeclareIDLookUp
-            Return ListRows(New DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable)
+            ' The declarations (BoEqtEvtDeclareTrn) whose ID starts with the text typed ("%%" all of them), or whose ex-date
+            ' it is, with their stock's name.
+            Dim exDate As Date
+            Dim result As DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable = If(Date.TryParse(EvtDecID, exDate),
+                FilteredFrom("BoEqtEvtDeclareTrn", New DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable, "ExecuteDate", exDate.Date),
+                FilteredFrom("BoEqtEvtDeclareTrn", New DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable, "qEvtDeclareID", EvtDecID & "%"))
+            For Each row As DataRow In result.Rows
+                row("StockName") = Desc("StockName", "aaAAASecuritySdf", "qStockCode", row("qStockCode"))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetEvtDeclareTrnByID(ByVal EvtDeclareID As String) As DsProEqtBo.BoEqtEvtDeclareTrnDataTable Implements ITransactionService.GetEvtDeclareTrnByID
@@ -387,11 +441,55 @@ Namespace Services
         End Function
 
         Public Function IncomeAdjSplitTran(ByVal TrnID As String, ByVal l_dSCGrossProceed As Double, ByVal l_dSCNetProceed As Double, ByVal l_dSCTaxGrossProceed As Double, ByVal l_dSCTaxExempGrossProceed As Double, ByVal l_dSCOtherCharges As Double, ByVal l_dSCTaxAmount As Double, ByVal l_dSCIncPur As Double, ByVal l_dFCNetProceed As Double, ByVal l_dFCTaxGrossProceed As Double, ByVal l_dFCTaxExempGrossProceed As Double, ByVal l_dFCOtherCharges As Double, ByVal l_dFCTaxAmount As Double, ByVal l_dFCIncPur As Double, ByVal l_dCummFV As Double, ByVal l_dTBuyCapital As Double, ByVal l_dBCummCost As Double, ByVal Remarks As String, ByVal AccDate As Boolean, ByVal l_dtCycleDate As Date, ByVal RevDate As Date) As String Implements ITransactionService.IncomeAdjSplitTran
-            Return NextNo("TRX") & "," & NextNo("TRX")
+            Return AdjustIncome(TrnID, True, Remarks, l_dtCycleDate, RevDate, IncomeFigures(l_dSCGrossProceed, l_dSCNetProceed, l_dSCTaxGrossProceed, l_dSCTaxExempGrossProceed, l_dSCOtherCharges, l_dSCTaxAmount, l_dSCIncPur, l_dFCNetProceed, l_dFCTaxGrossProceed, l_dFCTaxExempGrossProceed, l_dFCOtherCharges, l_dFCTaxAmount, l_dFCIncPur, l_dCummFV, l_dBCummCost))
         End Function
 
         Public Function IncomeAdjUpdateTran(ByVal TrnID As String, ByVal l_dSCGrossProceed As Double, ByVal l_dSCNetProceed As Double, ByVal l_dSCTaxGrossProceed As Double, ByVal l_dSCTaxExempGrossProceed As Double, ByVal l_dSCOtherCharges As Double, ByVal l_dSCTaxAmount As Double, ByVal l_dSCIncPur As Double, ByVal l_dFCNetProceed As Double, ByVal l_dFCTaxGrossProceed As Double, ByVal l_dFCTaxExempGrossProceed As Double, ByVal l_dFCOtherCharges As Double, ByVal l_dFCTaxAmount As Double, ByVal l_dFCIncPur As Double, ByVal l_dCummFV As Double, ByVal l_dTBuyCapital As Double, ByVal l_dBCummCost As Double, ByVal Remarks As String, ByVal AccDate As Boolean, ByVal l_dtCycleDate As Date, ByVal RevDate As Date) As String Implements ITransactionService.IncomeAdjUpdateTran
-            Return NextNo("TRX")
+            Return AdjustIncome(TrnID, False, Remarks, l_dtCycleDate, RevDate, IncomeFigures(l_dSCGrossProceed, l_dSCNetProceed, l_dSCTaxGrossProceed, l_dSCTaxExempGrossProceed, l_dSCOtherCharges, l_dSCTaxAmount, l_dSCIncPur, l_dFCNetProceed, l_dFCTaxGrossProceed, l_dFCTaxExempGrossProceed, l_dFCOtherCharges, l_dFCTaxAmount, l_dFCIncPur, l_dCummFV, l_dBCummCost))
+        End Function
+
+        ''' <summary>The income adjustment's figures, by the transaction's columns that the screen reads them back from.</summary>
+        Private Shared Function IncomeFigures(ByVal ParamArray figures() As Double) As Dictionary(Of String, Decimal)
+            Dim columns As String() = {"SCGrossProceed", "SCNetProceed", "BrokerageFee", "ClearingFee", "StampDuty", "OtherFee", "VAT", "TranProceed", "TranIncome", "TranGains", "TranAmortAccre", "TranExpenses", "TranBuyCapital", "CummFV", "CummCost"}
+            Return Enumerable.Range(0, columns.Length).ToDictionary(Function(i) columns(i), Function(i) CDec(figures(i)))
+        End Function
+
+        ''' <summary>
+        ''' An income transaction adjusted: the transaction (and its row of the transaction view) is reversed on the
+        ''' reversal date, and a copy of it under a new number holds the figures sent and the remarks, booked on the
+        ''' accounting date given. A split keeps the rest of each figure (the stored figure less the part sent) in a
+        ''' second copy. The answer is the new numbers, comma separated ("" when the transaction is not found).
+        ''' </summary>
+        Private Function AdjustIncome(ByVal TrnID As String, ByVal split As Boolean, ByVal Remarks As String, ByVal accDate As Date, ByVal revDate As Date, ByVal figures As Dictionary(Of String, Decimal)) As String
+            If Not Table("BoAAAPositionTrn").Select().Any(Function(r) Same(r("qEventTrxID"), TrnID)) Then Return ""
+            Dim ids As String() = If(split, {NextNo("TRX"), NextNo("TRX")}, {NextNo("TRX")})
+            For Each tableName As String In {"BoAAAPositionTrn", "v_BoAAAPositionTrn"}
+                Dim store As DataTable = Table(tableName)
+                SyncLock store
+                    For Each column As String In figures.Keys.Concat({"Remarks", "AccDate", "ReversalFlag", "RevDate"})
+                        If Not store.Columns.Contains(column) Then store.Columns.Add(column, GetType(String))
+                    Next
+                    For Each ori As DataRow In store.Select().Where(Function(r) Same(r("qEventTrxID"), TrnID)).ToArray()
+                        For part As Integer = 0 To ids.Length - 1
+                            Dim copy As DataRow = store.NewRow()
+                            copy.ItemArray = ori.ItemArray
+                            copy("qEventTrxID") = ids(part)
+                            For Each figure As KeyValuePair(Of String, Decimal) In figures
+                                Dim stored As Decimal = CDec(Num(ori(figure.Key)))
+                                copy(figure.Key) = ToType(If(part = 0, figure.Value, stored - Math.Sign(stored) * Math.Abs(figure.Value)), store.Columns(figure.Key).DataType)
+                            Next
+                            copy("Remarks") = Remarks
+                            copy("AccDate") = ToType(accDate, store.Columns("AccDate").DataType)
+                            copy("ReversalFlag") = ToType(0, store.Columns("ReversalFlag").DataType)
+                            store.Rows.Add(copy)
+                        Next
+                        ori("ReversalFlag") = ToType(1, store.Columns("ReversalFlag").DataType)
+                        ori("RevDate") = ToType(revDate, store.Columns("RevDate").DataType)
+                    Next
+                    store.AcceptChanges()
+                End SyncLock
+            Next
+            Return String.Join(",", ids)
         End Function
 
         Public Function PropDeal(ByVal FundCode As String, ByVal StockCode As String, ByVal ParcelCode As String, ByVal TranType As String, ByVal TradeDate As Date, ByVal arg5 As Boolean, ByVal RentPerSF As Double, ByVal GrossRent As Double, ByVal StartDate As Date, ByVal RentPeriod As Integer, ByVal RentFreePeriod As Integer, ByVal RentDeposit As Double, ByVal RentDepositType As String, ByVal OtherDeposit As Double, ByVal Tenant As String, ByRef ErrMsg As String, ByVal TradeDate2 As Date, ByVal CP As String, ByVal ExchangeRate As String, ByVal Commission As String, ByVal OtherExpenses As String, ByVal StampDuty As String, ByVal SettleDate As Date, ByVal textValue As String, ByVal Remark As String, Optional ByVal Taxes As String = "") As Boolean Implements ITransactionService.PropDeal
@@ -478,6 +576,8 @@ Namespace Services
                 If row.RowState = DataRowState.Deleted Then Continue For
                 ' A new event comes marked N (declared) or L (live) and is numbered here.
                 If IsDBNull(row("qEvtDeclareID")) OrElse {"", "N", "L"}.Contains(CStr(row("qEvtDeclareID"))) Then row("qEvtDeclareID") = NextNo("EVD")
+                ' The screen sends the ratio kind as its radio index and reads it back stored 1-based.
+                If Not IsDBNull(row("RatioType")) Then row("RatioType") = CInt(row("RatioType")) + 1
                 evtID = CStr(row("qEvtDeclareID"))
             Next
             Save(dsTrn)

@@ -1,0 +1,121 @@
+Imports DevExpress.XtraEditors
+Imports FendarenControls
+Imports ObreRo
+
+''' <summary>Jobs of issue 61 (parts 4 and 7: corporate event declarations, income adjustment), through their screens.</summary>
+Public Class Jobs61CTests
+
+    ' Types text into a look-up editor and leaves it, as a user does (a value the list lacks goes to ProcessNewValue).
+    Private Shared Sub TypeInto(ByVal editor As LookUpEdit, ByVal text As String)
+        editor.Controls.OfType(Of ComboBox)().First().Text = text
+        GetType(LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, Nothing)
+    End Sub
+
+    ' The editor is left (its Validated handler runs).
+    Private Shared Sub Leave(ByVal editor As Control)
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, {EventArgs.Empty})
+    End Sub
+
+    ' The rows of a table as text: the columns' values joined by spaces (numbers without trailing zeros).
+    Private Shared Function Lines(ByVal table As DataTable, ByVal ParamArray columns() As String) As String()
+        Return table.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", columns.Select(Function(c) If(TypeOf r(c) Is Decimal, CDec(r(c)).ToString("0.##", Globalization.CultureInfo.InvariantCulture), Convert.ToString(r(c)))))).ToArray()
+    End Function
+
+    ' PORTFOLIO > Equity > Corporate Event Declaration Screen: the corporate event codes are offered with their
+    ' descriptions; a bonus issue saved is found by its ID in the look-up and opens again; the sample dividend
+    ' EVD0001 opens, and its preview lists what each holding of the day before its ex-date gets.
+    <Fact>
+    Public Sub CorporateEventDeclarationFindsTheSavedDeclarationAndOpensTheSampleDividend()
+        SignIn()
+        Dim uc As New UcRPCorpEvtDeclaration
+        Dim remark As String = "J61C bonus " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim offered As String() = Nothing, savedDesc As String = Nothing, id As String = Nothing, found As String() = Nothing
+        Dim reopened As String() = Nothing, sample As String() = Nothing, preview As String() = Nothing
+        OpenTabCheckingLoad(uc, "Corporate Event Declaration Screen",
+                            Sub()
+                                Find(Of CheckEdit)(uc, "ChkNewEvt").Checked = True
+                                Find(Of FendarenLookUpEdit)(uc, "CmbStock").SetMyValue("5347")
+                                Dim tranCode = Find(Of FendarenLookUpEdit)(uc, "CmbTranCode")
+                                TypeInto(tranCode, "S")
+                                offered = Lines(CType(tranCode.Properties.DataSource, DataTable), "qTrnCode", "TrnDesc")
+                                tranCode.EditValue = "SB"
+                                Leave(tranCode)
+                                savedDesc = Find(Of TextEdit)(uc, "txtTranDesc").Text
+                                Find(Of TextEdit)(uc, "txtOldUnit").Text = "10"
+                                Find(Of TextEdit)(uc, "txtNewBonusUnit1").Text = "1"
+                                Find(Of TextEdit)(uc, "txtRatio").Text = "0.1"
+                                Find(Of MemoEdit)(uc, "MemoEditRemarks").Text = remark
+                                ' Saved; not generated now.
+                                Answers.Enqueue(DialogResult.OK)
+                                Answers.Enqueue(DialogResult.No)
+                                Press(uc, "BtnCorpSave")
+                                id = Convert.ToString(AppServer.Store.Table("BoEqtEvtDeclareTrn").Select().Single(Function(r) Convert.ToString(r("Remarks")) = remark)("qEvtDeclareID"))
+                                ' Its ID typed into the look-up offers it; chosen, it opens.
+                                Dim declareID = Find(Of FendarenLookUpEdit)(uc, "CmbEvtDeclareID")
+                                TypeInto(declareID, id)
+                                found = Lines(CType(declareID.Properties.DataSource, DataTable), "qEvtDeclareID", "StockName")
+                                declareID.EditValue = id
+                                Leave(declareID)
+                                reopened = {tranCode.Text, Find(Of TextEdit)(uc, "txtTranDesc").Text, Find(Of FendarenLookUpEdit)(uc, "CmbStock").Text, Find(Of TextEdit)(uc, "txtRatio").Text}
+                                declareID.SetMyValue("EVD0001")
+                                Leave(declareID)
+                                sample = {tranCode.Text, Find(Of TextEdit)(uc, "txtTranDesc").Text, Find(Of MemoEdit)(uc, "MemoEditRemarks").Text}
+                                uc.XtraTabCorpEvt.SelectedTabPage = uc.XtraTabPageCorpEvtPreview
+                                preview = Lines(CType(uc.GridControlCorp.DataSource, DataTable), "qFundCode", "PrevUFV", "TranUFV", "GrossProceed", "Tax", "NetProceed")
+                            End Sub)
+        Assert.Contains("SB Bonus issue", offered)
+        Assert.Contains("SM Merger entitlement", offered)
+        Assert.DoesNotContain("SP Equity purchase", offered)
+        Assert.Equal("Bonus issue", savedDesc)
+        Assert.Equal({id & " Tenaga Nasional Berhad"}, found)
+        Assert.Equal({"SB", "Bonus issue", "5347", "0.1"}, reopened)
+        Assert.Equal({"DV", "Dividend", "Interim dividend"}, sample)
+        ' 0.25 cents a unit on the 20,000 units XR2F01 held on 4 December 2026.
+        Assert.Contains("XR2F01 20000 0 50 0 50", preview)
+        ' No warning: only the save's own messages.
+        Assert.Equal({MYLanguage.Str_Record & " " & id & " " & MYLanguage.Str_HasBeenSucSaved, MYLanguage.Str_WishToGenCorpEvt}, Messages.ToArray())
+    End Sub
+
+    ' PORTFOLIO > Income Adjustment: the dividend J61CINC01 edited (its remarks) and saved is reversed and
+    ' replaced by a new transaction holding the figures the screen sends, which the list of its trade date then
+    ' shows in its place; J61CINC02 split at 200 of its 500 gross becomes two transactions, the part entered and
+    ' the rest.
+    <Fact>
+    Public Sub IncomeAdjustmentSavesTheAdjustmentAndTheSplitAndListsThem()
+        SignIn()
+        Dim uc As New UcRPIncomeAdj
+        Dim adjustedList As String() = Nothing, splitList As String() = Nothing
+        OpenTabCheckingLoad(uc, "Income Adjustment Screen",
+                            Sub()
+                                Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcTranList")
+                                PickFromList(uc, "CmbProductType", "Equity", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                Find(Of DateEdit)(uc, "dtpTranDate").DateTime = New Date(2026, 3, 4)
+                                Press(uc, "btnSaveSett")
+                                Find(Of TextEdit)(uc, "txtRemarks").Text = "Dividend of Maybank, adjusted"
+                                Answers.Enqueue(DialogResult.Yes)
+                                Press(uc, "btnSaveSett")
+                                adjustedList = ListedIn(grid, "qEventTrxID").ToArray()
+                                ' J61CINC02, now the first listed, split.
+                                Press(uc, "btnSaveSett")
+                                Press(uc, "btnSplit")
+                                Dim gross = Find(Of TextEdit)(uc, "txtSCGrossProceed")
+                                gross.Text = "200"
+                                GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(gross, {New System.ComponentModel.CancelEventArgs()})
+                                Answers.Enqueue(DialogResult.Yes)
+                                Press(uc, "btnSaveSett")
+                                splitList = ListedIn(grid, "qEventTrxID").ToArray()
+                            End Sub)
+        Dim store As DataTable = AppServer.Store.Table("BoAAAPositionTrn")
+        Dim figures = Function(id As String) {"SCGrossProceed", "SCNetProceed", "TranIncome", "TranExpenses", "qStockCode", "Remarks"}.Select(Function(c) Convert.ToString(store.Select("qEventTrxID = '" & id & "'").Single()(c))).ToArray()
+        Dim reversed = Function(id As String) Convert.ToString(store.Select("qEventTrxID = '" & id & "'").Single()("ReversalFlag"))
+        Dim adjusted As String = adjustedList.Single(Function(id) id <> "J61CINC02")
+        Assert.Contains(MYLanguage.Str_TransactionAdjusted & adjusted, Messages)
+        Assert.Equal({"500", "450", "500", "50", "1155", "Dividend of Maybank, adjusted"}, figures(adjusted))
+        Assert.Equal("1", reversed("J61CINC01"))
+        Dim parts As String() = splitList.Where(Function(id) id <> adjusted).ToArray()
+        Assert.Contains(MYLanguage.Str_TransactionSplit & vbNewLine & vbTab & parts(0) & vbNewLine & vbTab & parts(1), Messages)
+        Assert.Equal({"200", "180", "200", "20", "1155", "Second dividend of Maybank"}, figures(parts(0)))
+        Assert.Equal({"300", "270", "300", "30", "1155", "Second dividend of Maybank"}, figures(parts(1)))
+        Assert.Equal("1", reversed("J61CINC02"))
+    End Sub
+End Class
