@@ -102,12 +102,12 @@ Public Class GridScreensTests
         Dim first As Dictionary(Of String, String) = Nothing
         Dim clicked As Dictionary(Of String, String) = Nothing
         OpenTab(oUC, "Income Adjustment Screen", Sub()
+                                                     Find(Of DevExpress.XtraEditors.DateEdit)(oUC, "dtpTranDate").DateTime = New Date(2026, 3, 2)
                                                      Dim productType As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbProductType")
                                                      productType.PerformClick(productType.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo))
                                                      productType.ClosePopup()
                                                      productType.EditValue = "Equity"
                                                      Assert.Equal("EQT", productType.Text)
-                                                     Find(Of DevExpress.XtraEditors.DateEdit)(oUC, "dtpTranDate").DateTime = New Date(2026, 3, 2)
                                                      Dim view As GridView = ViewOf(oUC, "gcTranList")
                                                      Dim rows As List(Of String) = Enumerable.Range(0, view.RowCount).Select(Function(i) CStr(view.GetRowCellValue(i, "qEventTrxID"))).ToList()
                                                      Assert.Contains("GRIDINC002", rows)

@@ -88,8 +88,8 @@ Public Class Jobs61CTests
         OpenTabCheckingLoad(uc, "Income Adjustment Screen",
                             Sub()
                                 Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcTranList")
-                                PickFromList(uc, "CmbProductType", "Equity", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
                                 Find(Of DateEdit)(uc, "dtpTranDate").DateTime = New Date(2026, 3, 4)
+                                PickFromList(uc, "CmbProductType", "Equity", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
                                 Press(uc, "btnSaveSett")
                                 Find(Of TextEdit)(uc, "txtRemarks").Text = "Dividend of Maybank, adjusted"
                                 Answers.Enqueue(DialogResult.Yes)
