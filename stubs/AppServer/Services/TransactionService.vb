@@ -125,8 +125,8 @@ Namespace Services
         ''' <summary>
         ''' What each holding of the stock (on the day before the ex-date for holding basis 0, else on it, as GenerateCorpEvt
         ''' takes them) gets from the event: the dividend, the gross dividend and tax exempt dividend in cents a unit
-        ''' (TaxAProceed, TaxExProceed), tax at the tax rate in percent on the taxable part and other charges at their rate
-        ''' in percent on the gross; the units, the holding times the ratio at the exercise price, or (SD) the net dividend
+        ''' (TaxAProceed, TaxExProceed), tax at the tax rate on the taxable part (the screen's percent box holds the fraction)
+        ''' and other charges at their rate on the gross, as GenerateCorpEvt books them; the units, the holding times the ratio at the exercise price, or (SD) the net dividend
         ''' reinvested at the reinvestment price, rounded to the unit chosen (1, 0.1, 0.01 or 100; to the nearest, down or
         ''' up), added to the units and cost held (PrevUFV, PrevCostSC) where the entitlement is in the stock itself.
         ''' </summary>
@@ -150,8 +150,8 @@ Namespace Services
                 Dim costFC As Decimal = If(Num(held("ExchgRate")) > 0, Math.Round(costSC / CDec(Num(held("ExchgRate"))), 2), costSC)
                 Dim taxable As Decimal = Math.Round(units * CDec(DivRate) / 100, 2)
                 Dim exempt As Decimal = Math.Round(units * CDec(TEDivRate) / 100, 2)
-                Dim tax As Decimal = Math.Round(taxable * CDec(TaxRate) / 100, 2)
-                Dim others As Decimal = Math.Round((taxable + exempt) * CDec(OthFeeRate) / 100, 2)
+                Dim tax As Decimal = Math.Round(taxable * CDec(TaxRate), 2)
+                Dim others As Decimal = Math.Round((taxable + exempt) * CDec(OthFeeRate), 2)
                 Dim net As Decimal = taxable + exempt - tax - others
                 Dim reinvest As Boolean = OrgCode = "SD" AndAlso d_ReinvestPrice > 0
                 Dim added As Decimal = Calendar.Round(If(reinvest, net / CDec(d_ReinvestPrice), Math.Round(units * Ratio, 12)) / unit, 0, CInt(Choose(RoundingOpt + 1, 0, 2, 1))) * unit
