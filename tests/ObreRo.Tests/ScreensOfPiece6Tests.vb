@@ -664,8 +664,9 @@ Public Class ScreensOfPiece6Tests
     ' is refused and cleared; a drawdown on an account takes the account's currency, rate (its stored
     ' fractions: 5.25% plus 2.00%) and interest type (2, Floating), pays out the principal and interest
     ' less the expenses, and Save records it as a loan event of the account. Edit lists the account's
-    ' drawdowns of the trade date alone, with the account, and the one chosen is loaded again; the
-    ' account's holding lists no other product's position.
+    ' drawdowns of the trade date alone, with the account, and the one chosen is loaded again. The
+    ' drawdown opens the loan's position: O/S Holding lists it alone for the account, its principal
+    ' outstanding, and a payment installment picked from it takes its principal off.
     <Fact>
     Public Sub LoanDrawdownIsSaved()
         SignIn()
@@ -676,7 +677,8 @@ Public Class ScreensOfPiece6Tests
         Dim rate As Decimal
         Dim netProceed As Decimal
         Dim offered As List(Of String) = Nothing, listedEvents As List(Of String) = Nothing, listedAccounts As List(Of String) = Nothing
-        Dim holdingsListed As Integer = -1, accountLoaded As String = Nothing, principalLoaded As Decimal
+        Dim accountLoaded As String = Nothing, principalLoaded As Decimal
+        Dim holdingsListed As List(Of String) = Nothing, principalListed As List(Of String) = Nothing, principalOS As String = Nothing, principalAfterPayment As String = Nothing
         Dim clickLink = Sub(caption As String)
                             Dim link As LinkLabel = UiDriver.AllControls(uc).OfType(Of LinkLabel)().First(Function(l) l.Text = caption)
                             GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
@@ -719,9 +721,24 @@ Public Class ScreensOfPiece6Tests
                                             WhenShown(Of FormRLLoanHolding)(Sub(f)
                                                                                 f.cmbLoanAccCode.SetMyValue("LOANAC02")
                                                                                 f.btnList.PerformClick()
-                                                                                holdingsListed = CType(f.gcLoan.DataSource, DataTable).Rows.Count
+                                                                                holdingsListed = ListedIn(f.gcLoan, "qMasterID")
+                                                                                principalListed = ListedIn(f.gcLoan, "UnitFaceValue")
+                                                                                f.gvLoan.FocusedRowHandle = 0
+                                                                                f.btnSelect.PerformClick()
                                                                             End Sub)
                                             uc.btnHolding.PerformClick()
+                                            principalOS = uc.lblPrincipalOS.Text
+                                            uc.calcPrincipalAmt.Value = 200000D
+                                            uc.calcInterestAmt.Value = 6000D
+                                            uc.btnSave.PerformClick()
+                                            WhenShown(Of FormRLLoanHolding)(Sub(f)
+                                                                                f.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                                                                f.btnList.PerformClick()
+                                                                                f.gvLoan.FocusedRowHandle = 0
+                                                                                f.btnSelect.PerformClick()
+                                                                            End Sub)
+                                            uc.btnHolding.PerformClick()
+                                            principalAfterPayment = uc.lblPrincipalOS.Text
                                         End Sub)
         Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LOANAC01", "LOANAC02", "LN2026003"})
         Assert.Equal("", fundAfterRefusal)
@@ -741,8 +758,11 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({"LOANAC02"}, listedAccounts.ToArray())
         Assert.Equal("LOANAC02", accountLoaded)
         Assert.Equal(1000000D, principalLoaded)
-        Assert.Equal(0, holdingsListed)
-        Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!"}, Messages.ToArray())
+        Assert.Equal({CStr(saved("qEventTrxID"))}, holdingsListed.ToArray())
+        Assert.Equal(1000000D, CDec(principalListed.Single()))
+        Assert.Equal("1,000,000.00", principalOS)
+        Assert.Equal("800,000.00", principalAfterPayment)
+        Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!", "Record(s) Save!"}, Messages.ToArray())
     End Sub
     ' Loan > Approval: List shows the applications pending or rejected applied for within the dates,
     ' with the borrower's name, and sums them by status; Reject answered No leaves the focused one

@@ -256,8 +256,47 @@ Namespace Services
         Public Sub LoanEVT(ByVal EventID As String, ByVal MasterID As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal TradeDate2 As Date, ByVal LoanAccCode As String, ByVal FundCode As String, ByVal SCNetProceed As Decimal, ByVal TrnCode As String, ByVal PrincipalAmt As Decimal, ByVal IntRate As Double, ByVal InterestAmt As Decimal, ByVal PenaltyRate As Double, ByVal PenaltyAmt As Decimal, ByVal Expenses As Decimal, ByVal ExRate As Double, ByVal LPD As String, ByVal LDExpiryDate As Date, ByVal p19 As String, ByVal Remarks As String, ByVal ParcelID As String, ByVal p22 As Boolean) Implements IProcessingService.LoanEVT
             ' A loan event is a position transaction of the loan account (ContractNote): a new one gets an
             ' id of its own, one loaded again (EventID) is replaced; premium and expenses are stored negated.
-            Upsert("BoAAAPositionTrn", 1, "qEventTrxID", If(String.IsNullOrEmpty(EventID), NextNo("LON"), EventID), "qMasterID", MasterID, "qTrnCode", TrnCode, "ContractNote", LoanAccCode, "qFundCode", FundCode, "TradeDate", TradeDate, "AccDate", AccDate, "PayDate", SettleDate,
-                   "UnitFaceValue", PrincipalAmt, "TranPrice", IntRate, "TranIncome", InterestAmt, "TranYTM", PenaltyRate, "TranPreAcq", -PenaltyAmt, "TranExpenses", -Expenses, "SCNetProceed", SCNetProceed, "ExchgRateSF", ExRate, "LCD", LPD, "NCD", LDExpiryDate, "ParcelID", ParcelID, "Remarks", Remarks)
+            ' A drawdown opens the loan's position, its own id its master and parcel; the later events name the
+            ' position picked from O/S Holding (MasterID, ParcelID), which is then booked again from its events.
+            Dim sEventID As String = If(String.IsNullOrEmpty(EventID), NextNo("LON"), EventID)
+            Dim sMasterID As String = If(String.IsNullOrEmpty(MasterID), sEventID, MasterID)
+            Upsert("BoAAAPositionTrn", 1, "qEventTrxID", sEventID, "qMasterID", sMasterID, "qTrnCode", TrnCode, "ContractNote", LoanAccCode, "qFundCode", FundCode, "TradeDate", TradeDate, "AccDate", AccDate, "PayDate", SettleDate,
+                   "UnitFaceValue", PrincipalAmt, "TranPrice", IntRate, "TranIncome", InterestAmt, "TranYTM", PenaltyRate, "TranPreAcq", -PenaltyAmt, "TranExpenses", -Expenses, "SCNetProceed", SCNetProceed, "ExchgRateSF", ExRate, "LCD", LPD, "NCD", LDExpiryDate,
+                   "ParcelID", If(String.IsNullOrEmpty(ParcelID), sMasterID, ParcelID), "Remarks", Remarks)
+            BookLoanPosition(sMasterID)
+        End Sub
+
+        ''' <summary>
+        ''' The loan's position (product LON, its account as the stock held) as its events make it, a history row on
+        ''' each event's accounting date: the principal outstanding (a drawdown and an interest capitalised add their
+        ''' principal, the other events take theirs off), the interest rate of the latest event giving one, the payment
+        ''' dates of the latest drawdown or installment, the account's maturity, and the interest, capitalised interest,
+        ''' penalty and handling fees paid so far.
+        ''' </summary>
+        Private Shared Sub BookLoanPosition(ByVal masterID As String)
+            Delete("BoAAAPositionMstHst", "qMasterID", masterID)
+            Dim principal, intPaid, intCapitalised, penaltyPaid, feesPaid As Double
+            Dim rate, lcd, ncd As Object
+            For Each evt As DataRow In PlainRows("BoAAAPositionTrn", "qMasterID", masterID).Select("", "AccDate, qEventTrxID")
+                Dim code As String = Text(evt("qTrnCode"))
+                principal += If(code = "LD" OrElse code = "LK", 1, -1) * Num(evt("UnitFaceValue"))
+                If code = "LK" Then
+                    intCapitalised += Num(evt("TranIncome"))
+                ElseIf code <> "LD" Then
+                    intPaid += Num(evt("TranIncome"))
+                End If
+                penaltyPaid -= Num(evt("TranPreAcq"))
+                feesPaid -= Num(evt("TranExpenses"))
+                If Num(evt("TranPrice")) <> 0 Then rate = evt("TranPrice")
+                If code = "LD" OrElse code = "LP" Then
+                    lcd = evt("LCD")
+                    ncd = evt("NCD")
+                End If
+                Upsert("BoAAAPositionMstHst", 2, "qMasterID", masterID, "HistoryDate", CDate(ToType(evt("AccDate"), GetType(Date))).Date, "ParcelID", evt("ParcelID"), "qFundCode", evt("qFundCode"),
+                       "qLoanAccCode", evt("ContractNote"), "qStockCode", evt("ContractNote"), "qProductType", "LON", "UnitFaceValue", principal, "PurchaseYTM", rate, "LCD", lcd, "NCD", ncd,
+                       "MaturityDate", Find("MaturityDate", "BoLonApplicationMstSdf", "qLoanAccCode", evt("ContractNote")), "IntPaid", intPaid, "IntCapitalise", intCapitalised,
+                       "PenaltyIntPaid", penaltyPaid, "ExpensePaid", feesPaid)
+            Next
         End Sub
 
         Public Sub MMBatchUplift(ByVal DTCashMstHst As DataTable, ByVal UpliftDate As Date, ByVal Interest As String, ByVal Remarks As String) Implements IProcessingService.MMBatchUplift

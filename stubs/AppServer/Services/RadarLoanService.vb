@@ -59,13 +59,13 @@ Namespace Services
             Return LoanHoldings(LoanAccCode, arg1, MaturityDate)
         End Function
 
-        ''' <summary>The loan (LON) positions of the account and fund asked ("%%" any), each as it stands now
-        ''' (its latest row), and where a date is given those maturing on or before it.</summary>
+        ''' <summary>The loan (LON) positions of the account and fund asked ("%%" any) with principal outstanding,
+        ''' each as it stands now (its latest row), and where a date is given those maturing on or before it.</summary>
         Private Shared Function LoanHoldings(ByVal LoanAccCode As String, ByVal FundCode As String, ByVal maturesBy As Date?) As DataTable
             Dim result As DataTable = Filtered(Table("BoAAAPositionMstHst").Clone(), "qProductType", "LON", "qLoanAccCode", LoanAccCode, "qFundCode", FundCode)
             Dim current As DataRow() = LatestHoldings("qProductType", "LON")
             For Each row As DataRow In result.Rows.Cast(Of DataRow)().ToList()
-                If Not current.Any(Function(c) Same(c("qMasterID"), row("qMasterID")) AndAlso Same(c("HistoryDate"), row("HistoryDate"))) OrElse
+                If Not current.Any(Function(c) Same(c("qMasterID"), row("qMasterID")) AndAlso Same(c("HistoryDate"), row("HistoryDate"))) OrElse Num(row("UnitFaceValue")) = 0 OrElse
                    (maturesBy.HasValue AndAlso Not InRange(row, "MaturityDate", Date.MinValue, maturesBy.Value)) Then result.Rows.Remove(row)
             Next
             Return result
