@@ -35,12 +35,33 @@ Namespace Services
         End Function
 
         Public Sub GENEvent(ByVal DtTempPT As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal NewStockCode As String, ByVal DerType As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal MaturityDate As Date, ByVal PurchaseDate As Date, ByVal RiskCP As String, ByVal TradeCP As String, ByVal Currency As String, ByVal AssetAccType As String, ByVal ParcelAve As String, ByVal ValMethod As String, ByVal InvType As String, ByVal Price As String, ByVal Yield As String, ByVal ExcelBasis As Integer, ByVal InterestRate As String, ByVal Frequency As String, ByVal LCD As Date, ByVal NCD As Date, ByVal FirstPmtDate As Date, ByVal PmtFormula As Integer, ByVal mmRemarks As String, ByVal arg27 As String) Implements IRadarDerivativeService.GENEvent
-            ' One position transaction a fund of the grid, all of the parcel.
+            ' One position transaction a fund of the grid, all of the parcel. An opening (GO) holds each fund's units
+            ' as a position of its own (the transaction's id its master) in the parcel, from the accounting date, on the
+            ' product's terms as List Holding and the close read them back (type, dates, rates, day count, frequency,
+            ' payment formula, valuation, investment type, currency), at its cost; a close (GC, its units sent negative) takes
+            ' its units off the position of the row (qMasterID) from the accounting date, and its cost in proportion.
             For Each row As DataRow In DtTempPT.Rows
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
-                Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("GEN"), "ParcelID", ParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN", "qDerType", DerType, "qTrnCode", TrnCode,
+                Dim sEventID As String = NextNo("GEN")
+                Dim sMasterID As String = If(TrnCode = "GO" OrElse Not DtTempPT.Columns.Contains("qMasterID"), sEventID, Text(row("qMasterID")))
+                Dim units As Double = Num(row("UnitFaceValue"))
+                Insert("BoAAAPositionTrn", "qEventTrxID", sEventID, "qMasterID", sMasterID, "ParcelID", ParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN", "qDerType", DerType, "qTrnCode", TrnCode,
                        "TradeDate", TradeDate, "AccDate", AccDate, "SettleDate", SettleDate, "MaturityDate", MaturityDate, "PurchaseDate", PurchaseDate, "qCPCode", TradeCP, "RiskCPCode", RiskCP, "SettCurrency", Currency,
-                       "UnitFaceValue", Num(row("UnitFaceValue")), "TranPrice", Num(Price), "GrossProceed", Num(row("GrossProceed")), "Expenses", Num(row("Expenses")), "NetProceed", Num(row("NetProceed")), "Remarks", mmRemarks)
+                       "UnitFaceValue", units, "TranPrice", Num(Price), "GrossProceed", Num(row("GrossProceed")), "Expenses", Num(row("Expenses")), "NetProceed", Num(row("NetProceed")), "Remarks", mmRemarks)
+                If TrnCode = "GO" Then
+                    Upsert("BoAAAPositionMstHst", 2, "qMasterID", sMasterID, "HistoryDate", AccDate.Date, "ParcelID", ParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN",
+                           "DerType", DerType, "qInvType", If(InvType, ""), "ValMethod", If(ValMethod, ""), "iCalcMethod", PmtFormula, "Basis", ExcelBasis, "Frequency", If(Frequency, ""), "fIntRate", If(InterestRate, ""),
+                           "StockCurrency", Currency, "PurchaseDate", PurchaseDate, "PurchaseYTM", Num(Yield), "LCD", LCD, "NCD", NCD, "MaturityDate", MaturityDate, "UnitFaceValue", units, "CostSC", -Num(row("NetProceed")))
+                ElseIf TrnCode = "GC" Then
+                    Dim held As DataRow = LatestHoldings("qMasterID", sMasterID).FirstOrDefault()
+                    If held Is Nothing OrElse Num(held("UnitFaceValue")) = 0 Then Continue For
+                    Dim left As Double = Num(held("UnitFaceValue")) + units
+                    Dim position As New List(Of Object) From {"qMasterID", sMasterID, "HistoryDate", AccDate.Date, "UnitFaceValue", left, "CostSC", Num(held("CostSC")) * left / Num(held("UnitFaceValue"))}
+                    For Each column As DataColumn In held.Table.Columns
+                        If Not {"qMasterID", "HistoryDate", "UnitFaceValue", "CostSC"}.Contains(column.ColumnName) Then position.AddRange({column.ColumnName, held(column)})
+                    Next
+                    Upsert("BoAAAPositionMstHst", 2, position.ToArray())
+                End If
             Next
         End Sub
 
@@ -148,10 +169,15 @@ Namespace Services
         End Function
 
         Public Function LoadGENHoldingbyFundNStock(ByVal FundCode As String, ByVal StockCode As String) As DataTable Implements IRadarDerivativeService.LoadGENHoldingbyFundNStock
-            ' The holdings of the stock, of the fund given (every fund for "%%"), as plain rows with the holdings' typed
-            ' columns (the units as numbers: the screen adds them up).
+            ' The holdings of the stock, of the fund given (every fund for "%%"), each as it stands now (its latest row)
+            ' with units held, as plain rows with the holdings' typed columns (the units as numbers: the screen adds them up).
+            Dim held As DataTable = ListRows(New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            Dim current As DataRow() = LatestHoldings("qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+            For Each row As DataRow In held.Rows.Cast(Of DataRow)().ToList()
+                If Not current.Any(Function(c) Same(c("qMasterID"), row("qMasterID")) AndAlso Same(c("HistoryDate"), row("HistoryDate"))) OrElse Num(row("UnitFaceValue")) = 0 Then held.Rows.Remove(row)
+            Next
             Dim result As New DataTable("BoAAAPositionMstHst")
-            result.Merge(ListRows(New FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode)))
+            result.Merge(held)
             Return result
         End Function
 
