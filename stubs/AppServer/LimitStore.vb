@@ -328,16 +328,17 @@ Public Module LimitStore
         Next
     End Sub
 
-    ''' <summary>Copies the source fund's row to the new fund code(s) with the names given; False when the source is not stored.</summary>
-    Public Function CopyFund(ByVal sourceFundCode As String, ByVal fundCode As String, ByVal fundName As String, ByVal fundCode2 As String, ByVal fundName2 As String) As Boolean
+    ''' <summary>Copies the source fund's row to the new fund code(s) with the names, prefixes and descriptions given, under the
+    ''' agent given; False when the source is not stored.</summary>
+    Public Function CopyFund(ByVal sourceFundCode As String, ByVal agentCode As String, ByVal fundCode As String, ByVal fundName As String, ByVal fundPrefix As String, ByVal fundDesc As String, ByVal fundCode2 As String, ByVal fundName2 As String, ByVal fundPrefix2 As String, ByVal fundDesc2 As String) As Boolean
         Dim source As DataTable = StoreRows("aaAAAFundSdf", "qFundCode", sourceFundCode)
         If source.Rows.Count = 0 Then Return False
-        For Each target In {Tuple.Create(fundCode, fundName), Tuple.Create(fundCode2, fundName2)}
+        Dim given As String() = {"qFundCode", "FundName", "FundPrefix", "FundDesc", "AgentCode"}
+        For Each target In {Tuple.Create(fundCode, fundName, fundPrefix, fundDesc), Tuple.Create(fundCode2, fundName2, fundPrefix2, fundDesc2)}
             If String.IsNullOrEmpty(target.Item1) Then Continue For
-            Dim pairs As New List(Of Object)
+            Dim pairs As New List(Of Object) From {"qFundCode", target.Item1, "FundName", target.Item2, "FundPrefix", target.Item3, "FundDesc", target.Item4, "AgentCode", agentCode}
             For Each column As DataColumn In source.Columns
-                pairs.Add(column.ColumnName)
-                pairs.Add(If(column.ColumnName = "qFundCode", target.Item1, If(column.ColumnName = "FundName", CObj(target.Item2), source.Rows(0)(column))))
+                If Not given.Contains(column.ColumnName) Then pairs.AddRange({column.ColumnName, source.Rows(0)(column)})
             Next
             SdfStore.Upsert("aaAAAFundSdf", 1, pairs.ToArray())
         Next

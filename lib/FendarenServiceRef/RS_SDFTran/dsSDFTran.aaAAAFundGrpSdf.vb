@@ -6,7 +6,7 @@ Namespace RS_SDFTran
             Inherits FendarenDataTable(Of aaAAAFundGrpSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAAFundGrpSdf", "qFundGrpCode", GetType(String), "FundGrpPrefix", GetType(Int32), "FundGrpPrefixMap", GetType(Int32), "FundGrpType", GetType(String), "KeyInDate", GetType(DateTime), "KeyInBy", GetType(String))
+                MyBase.New("aaAAAFundGrpSdf", "qFundGrpCode", GetType(String), "FundGrpName", GetType(String), "FundGrpPrefix", GetType(Int32), "FundGrpPrefixMap", GetType(Int32), "FundGrpType", GetType(String), "KeyInDate", GetType(DateTime), "KeyInBy", GetType(String))
             End Sub
 
             Public Function NewaaAAAFundGrpSdfRow() As aaAAAFundGrpSdfRow

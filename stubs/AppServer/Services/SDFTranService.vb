@@ -102,7 +102,7 @@ Namespace Services
         End Function
 
         Public Function DupFund(ByVal SourceFundCode As String, ByVal FundCode As String, ByVal FundPrefix As String, ByVal FundName As String, ByVal FundDesc As String, ByVal FundCode2 As String, ByVal FundPrefix2 As String, ByVal FundName2 As String, ByVal FundDesc2 As String, ByVal EPFCode As String, ByVal FundCurrency As String, ByVal FundType As String, ByVal PPAAccountNo As String, ByVal AgentCode As String) As Boolean Implements ISDFTranService.DupFund
-            Return CopyFund(SourceFundCode, FundCode, FundName, FundCode2, FundName2)
+            Return CopyFund(SourceFundCode, AgentCode, FundCode, FundName, FundPrefix, FundDesc, FundCode2, FundName2, FundPrefix2, FundDesc2)
         End Function
 
         Public Function GetFundGroupLookUp(ByVal qFundGrpCode As String, ByVal Top As String) As dsSDFTran.paaAAAFundGrpSdfLookUpDataTable Implements ISDFTranService.GetFundGroupLookUp

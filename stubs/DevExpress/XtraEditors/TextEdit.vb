@@ -122,6 +122,14 @@ Namespace DevExpress.XtraEditors
             SetEditValueCore(ParseText(m_inner.Text), True)
         End Sub
 
+        ' A plain TextEdit holds its text as its value, also when the text set is the one the box already shows
+        ' (the TextBox then raises no TextChanged): Text = "" leaves EditValue "".
+        Protected Overrides Sub SetText(value As String)
+            Dim shown As Boolean = m_inner IsNot Nothing AndAlso m_inner.Text = value
+            MyBase.SetText(value)
+            If shown AndAlso [GetType]() Is GetType(TextEdit) AndAlso Not IsNumeric AndAlso Not IsDateTime Then SetEditValueCore(m_inner.Text, True)
+        End Sub
+
         Private Sub TextBox_Leave(sender As Object, e As EventArgs)
             If IsNumeric OrElse IsDateTime OrElse Properties.DisplayFormat.FormatType <> DevExpress.Utils.FormatType.None Then UpdateDisplay()
         End Sub
