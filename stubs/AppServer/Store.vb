@@ -398,6 +398,8 @@ Public Module Store
         Next
         Dim securities As DataTable = Table("aaDerSecurityPdf")
         For Each row As DataRow In view.Rows
+            ' a position stored without a currency shows its security's
+            If view.Columns.Contains("StockCurrency") AndAlso String.IsNullOrEmpty(Text(row("StockCurrency"))) Then row("StockCurrency") = ToType(Find("StockCurrency", "aaAAASecuritySdf", "qStockCode", row("qStockCode")), view.Columns("StockCurrency").DataType)
             Dim security As DataRow = securities.Select().FirstOrDefault(Function(d) Same(d("qStockCode"), Text(row("qStockCode"))))
             If security Is Nothing Then Continue For
             For Each pair In derivative.Where(Function(p) securities.Columns.Contains(p.Value))
