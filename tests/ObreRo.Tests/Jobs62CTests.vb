@@ -88,7 +88,7 @@ Public Class Jobs62CTests
                             End Sub)
         Assert.Contains("Attribute Code NOSUCHCODE Not Found", Messages)
         Dim attribute As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 5).ToUpper()
-        Dim others = Function() Described("_AgentAttributeSdf", "AgentAttributeCode", "AgentAttribute", "Description").Where(Function(r) Not r.Contains(attribute)).ToArray()
+        Dim others = Function() Described("_AgentAttributeSdf", "AgentAttributeCode", "AgentAttribute", "Description").Where(Function(r) Not r.Contains(attribute)).OrderBy(Function(r) r).ToArray()
         Dim before As String() = others()
         Dim status As New FormRAGAgentAttributeSdf
         status.SetAttriCode("AgentStatus")
