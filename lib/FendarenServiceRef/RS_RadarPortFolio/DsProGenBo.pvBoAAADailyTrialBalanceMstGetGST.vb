@@ -6,7 +6,7 @@ Namespace RS_RadarPortFolio
             Inherits FendarenDataTable(Of pvBoAAADailyTrialBalanceMstGetGSTRow)
 
             Public Sub New()
-                MyBase.New("pvBoAAADailyTrialBalanceMstGetGST", "ActualGST", GetType(String), "ActualServ", GetType(String), "GLCode", GetType(String), "GST", GetType(String), "GSTAmt", GetType(Decimal), "Remark", GetType(String), "Serv", GetType(String), "ServAmt", GetType(Decimal), "TBDate", GetType(DateTime), "qCurrencyCode", GetType(String))
+                MyBase.New("pvBoAAADailyTrialBalanceMstGetGST", "GLCode", GetType(String), "GSTAmt", GetType(Decimal), "ServAmt", GetType(Decimal), "TBDate", GetType(DateTime), "qCurrencyCode", GetType(String), "qFundCode", GetType(String))
             End Sub
 
             Public Function NewpvBoAAADailyTrialBalanceMstGetGSTRow() As pvBoAAADailyTrialBalanceMstGetGSTRow

@@ -20,7 +20,8 @@ Namespace Services
         End Function
 
         Public Function GetOptionByFieldID(ByVal p1 As Integer) As dsClAutoWizard._AutoWizardOptionDataTable Implements IAutoWizardService.GetOptionByFieldID
-            Return Rows(New dsClAutoWizard._AutoWizardOptionDataTable)
+            ' The choices (title, value) of that look-up field.
+            Return ListRows(New dsClAutoWizard._AutoWizardOptionDataTable, "AWO_AWF_ID", p1)
         End Function
 
         Public Function GetAutoWizardTree() As dsClAutoWizard._AutoWizardTreeDataTable Implements IAutoWizardService.GetAutoWizardTree

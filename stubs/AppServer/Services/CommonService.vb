@@ -7,8 +7,9 @@ Namespace Services
         Implements ICommonService
 
         Public Function GetAuditLogLastAladdinExportPOS(ByVal DtBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable Implements ICommonService.GetAuditLogLastAladdinExportPOS
-            ' The latest entry GenerateAladdinDailyPositionFile wrote.
-            Return RowsSorted(New dsSDFGeneral.aaAAAAuditLogDataTable, "ActionDate DESC", "Module", "ALADDIN")
+            ' The latest entry GenerateAladdinDailyPositionFile wrote for the positions of that business date (its file, POS_yyyyMMdd.csv).
+            Dim fileName As String = "POS_" & DtBizDate.ToString("yyyyMMdd") & ".csv"
+            Return RowsWhere(New dsSDFGeneral.aaAAAAuditLogDataTable, Function(r) Matches(r, {"Module", "ALADDIN", "TableName", "POS"}) AndAlso IO.Path.GetFileName(If(Text(r("StatementValues")), "")) = fileName, "ActionDate DESC")
         End Function
 
         ''' <summary>Writes the positions held on the date (fund, stock, units; traded by then and not matured before it)
@@ -68,7 +69,12 @@ Namespace Services
         End Function
 
         Public Function GetFoIntBloombergAIMTrnByDate(ByVal DtBizDate As Date) As DsProGenFo.FoIntBloombergAIMTrnDataTable Implements ICommonService.GetFoIntBloombergAIMTrnByDate
-            Return Rows(New DsProGenFo.FoIntBloombergAIMTrnDataTable)
+            ' The Bloomberg AIM trades uploaded on that day, as the import log lists them.
+            Dim result As DsProGenFo.FoIntBloombergAIMTrnDataTable = ListRows(New DsProGenFo.FoIntBloombergAIMTrnDataTable)
+            For Each row As DataRow In result.Select()
+                If Not InRange(row, "UploadTime", DtBizDate, DtBizDate) Then result.Rows.Remove(row)
+            Next
+            Return result
         End Function
 
         Public Function RunQuery(Optional ByVal strSQL As String = "") As DataSet Implements ICommonService.RunQuery
@@ -86,8 +92,8 @@ Namespace Services
         End Sub
 
         Public Function GetAuditLogLastCyberBOS(ByVal GetBoBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable Implements ICommonService.GetAuditLogLastCyberBOS
-            ' The latest entry AuditLogManual wrote for the CyberBOS import.
-            Return RowsSorted(New dsSDFGeneral.aaAAAAuditLogDataTable, "ActionDate DESC", "Module", "CYBERBOS")
+            ' The latest entry AuditLogManual wrote for the CyberBOS import on that business date.
+            Return RowsWhere(New dsSDFGeneral.aaAAAAuditLogDataTable, Function(r) Matches(r, {"Module", "CYBERBOS"}) AndAlso InRange(r, "ActionDate", GetBoBizDate, GetBoBizDate), "ActionDate DESC")
         End Function
 
         Public Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal p4 As String) Implements ICommonService.AddProcessLog

@@ -13,6 +13,8 @@ Namespace Services
         End Sub
 
         Public Function GetParamNames(ByVal procedureName As String) As String() Implements IExcelService.GetParamNames
+            ' Plain stand-in: the parameters of a report's stored procedure are the real database's (SQL Server's
+            ' catalogue), which is not here; none.
             Return New String() {}
         End Function
 

@@ -104,7 +104,8 @@ Namespace Services
         End Function
 
         Public Function FENNODEX_GetImportedTransactionProcessFlagX_Count() As Integer Implements IRadarPortFolioService.FENNODEX_GetImportedTransactionProcessFlagX_Count
-            Return 0
+            ' The imported trades the import left as exceptions (ProcessFlag X).
+            Return Listing("TmpFENNODEX_AIMS_TradeImport", "ProcessFlag", "X").Rows.Count
         End Function
 
         Public Function FENNODEX_ProcessBloombergAIMTradeFiles(ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_ProcessBloombergAIMTradeFiles
@@ -143,7 +144,7 @@ Namespace Services
         End Sub
 
         Public Function GenerateECLDiminutionReport(ByVal DtRptDate As Date) As DsProBndBo.ECLDiminutionReportDataTable Implements IRadarPortFolioService.GenerateECLDiminutionReport
-            Return ListRows(New DsProBndBo.ECLDiminutionReportDataTable)
+            Return ListRows(New DsProBndBo.ECLDiminutionReportDataTable, "HistoryDate", DtRptDate.Date)
         End Function
 
         Public Function GenerateSPPIPassFailReport(ByVal DtRptDate As Date) As DsProBndBo.SPPIPassFailReportDataTable Implements IRadarPortFolioService.GenerateSPPIPassFailReport
@@ -155,7 +156,7 @@ Namespace Services
         End Function
 
         Public Function GetaaAAASqlEnqSdfByID(ByVal TemplateID As String) As dsSDFGeneral.aaAAASqlEnqSdfDataTable Implements IRadarPortFolioService.GetaaAAASqlEnqSdfByID
-            Return ListRows(New dsSDFGeneral.aaAAASqlEnqSdfDataTable)
+            Return ListRows(New dsSDFGeneral.aaAAASqlEnqSdfDataTable, "qEnqScriptID", TemplateID)
         End Function
 
         Public Sub GetActiveRSPRecord() Implements IRadarPortFolioService.GetActiveRSPRecord
@@ -280,7 +281,13 @@ Namespace Services
         End Function
 
         Public Function GetFoAAAInstructionTrnByMultipleID(ByVal RepID As String) As DsProGenFo.FoAAAInstructionTrnDataTable Implements IRadarPortFolioService.GetFoAAAInstructionTrnByMultipleID
-            Return ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable)
+            ' The instructions whose IDs the list joins with commas (FormInstructionList's choice).
+            Dim ids As String() = If(RepID, "").Split(","c).Select(Function(id) id.Trim()).ToArray()
+            Dim result As DsProGenFo.FoAAAInstructionTrnDataTable = ListRows(New DsProGenFo.FoAAAInstructionTrnDataTable)
+            For Each row As DataRow In result.Select()
+                If Not ids.Any(Function(id) Same(row("qInstructionID"), id)) Then result.Rows.Remove(row)
+            Next
+            Return result
         End Function
 
         Public Sub GetFPXEMandateRecord() Implements IRadarPortFolioService.GetFPXEMandateRecord
@@ -289,11 +296,40 @@ Namespace Services
         End Sub
 
         Public Function GetFundExpenses4TranApproval(ByVal DtBizDate As Date, ByVal GetBoBizDate As Date, ByVal BaseCurrencyCountryCode As String, ByVal Site As String) As DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable Implements IRadarPortFolioService.GetFundExpenses4TranApproval
-            Return ListRows(New DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable)
+            ' The fund expense payments of the date chosen that wait for approval: to upload (UploadFlag AT) or
+            ' to cancel (AC), as the fund expenses payment screen saves them when the company approves them.
+            Dim result As New DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable
+            result.TableName = "BoAAAExpPaymentTrn"
+            ListRows(result)
+            result.TableName = "sp_GetFundExpenses4TranApproval"
+            For Each row As DataRow In result.Select()
+                If Not (Same(row("UploadFlag"), "AT") OrElse Same(row("UploadFlag"), "AC")) OrElse Not InRange(row, "PaymentDate", DtBizDate, DtBizDate) Then result.Rows.Remove(row)
+            Next
+            Return result
         End Function
 
         Public Function GetGSTAmtNServAmtbyTBDateNShortGL(ByVal MainMonth As String, ByVal LongGL As String, ByVal ShortGL As String) As DsProGenBo.pvBoAAADailyTrialBalanceMstGetGSTDataTable Implements IRadarPortFolioService.GetGSTAmtNServAmtbyTBDateNShortGL
-            Return ListRows(New DsProGenBo.pvBoAAADailyTrialBalanceMstGetGSTDataTable)
+            ' Each fund's GST (the balance, debit less credit, of the payment type's GST GL code) and service
+            ' amount (of its service GL, by short code) on the month's last trial balance date.
+            Dim month As Date = CDate(MainMonth)
+            Dim ofMonth As DataRow() = Table("BoAAADailyTrialBalanceMst").Select().Where(Function(r) InRange(r, "TBDate", New Date(month.Year, month.Month, 1), New Date(month.Year, month.Month, 1).AddMonths(1).AddDays(-1)) AndAlso
+                                                                                            (Same(r("GLCode"), LongGL) OrElse (r.Table.Columns.Contains("ShortGL") AndAlso Same(r("ShortGL"), ShortGL)))).ToArray()
+            Dim result As New DsProGenBo.pvBoAAADailyTrialBalanceMstGetGSTDataTable
+            If ofMonth.Length = 0 Then Return result
+            Dim tbDate As Date = ofMonth.Max(Function(r) CDate(ToType(r("TBDate"), GetType(Date))))
+            Dim balance = Function(r As DataRow) Num(r("DebitAmt")) - Num(r("CreditAmt"))
+            For Each fund In ofMonth.Where(Function(r) InRange(r, "TBDate", tbDate, tbDate)).GroupBy(Function(r) Text(r("qFundCode")))
+                Dim row As DsProGenBo.pvBoAAADailyTrialBalanceMstGetGSTRow = result.NewpvBoAAADailyTrialBalanceMstGetGSTRow()
+                row("qFundCode") = fund.Key
+                row("GLCode") = LongGL
+                row("qCurrencyCode") = fund.First()("qCurrencyCode")
+                row("TBDate") = tbDate
+                row("GSTAmt") = fund.Where(Function(r) Same(r("GLCode"), LongGL)).Sum(balance)
+                row("ServAmt") = fund.Where(Function(r) r.Table.Columns.Contains("ShortGL") AndAlso Same(r("ShortGL"), ShortGL)).Sum(balance)
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetGSTByUploadFlag(ByVal arg0 As Integer) As DataTable Implements IRadarPortFolioService.GetGSTByUploadFlag
@@ -313,11 +349,19 @@ Namespace Services
         End Function
 
         Public Function GetInvEvtGrpIDLookup(ByVal EvtDecID As String, ByVal Top As Integer) As DsProEqtBo.InvEventLookupDataTable Implements IRadarPortFolioService.GetInvEvtGrpIDLookup
-            Return ListRows(New DsProEqtBo.InvEventLookupDataTable)
+            ' The event groups (with their events' names) whose ID starts with the text typed ("%%" any), the first Top of them.
+            Dim result As New DsProEqtBo.InvEventLookupDataTable
+            For Each row As DataRow In Listing("BoAAAInvEventTrn", "qEventGroupID", If(EvtDecID, "") & "%").Rows
+                If result.Rows.Count >= Top Then Exit For
+                If result.Select().Any(Function(r) Same(r("qEventGroupID"), row("qEventGroupID")) AndAlso Same(r("EventName"), row("EventName"))) Then Continue For
+                result.Rows.Add(row("qEventGroupID"), row("EventName"))
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetInvEvtGrpRec(ByVal GroupID As String) As DsProEqtBo.BoAAAInvEventTrnDataTable Implements IRadarPortFolioService.GetInvEvtGrpRec
-            Return ListRows(New DsProEqtBo.BoAAAInvEventTrnDataTable)
+            Return ListRows(New DsProEqtBo.BoAAAInvEventTrnDataTable, "qEventGroupID", GroupID)
         End Function
 
         Public Function GetIRSCashFlow(ByVal MasterBuyID As String) As DataTable Implements IRadarPortFolioService.GetIRSCashFlow
@@ -337,7 +381,12 @@ Namespace Services
         End Function
 
         Public Function GetMissingBPAMRatings(ByVal DtBizDate As Date) As DataTable Implements IRadarPortFolioService.GetMissingBPAMRatings
-            Return Listing("GetMissingBPAMRatings")
+            ' A plain stand-in: the ratings missing are those of the outside rating agency's (BPAM) file of the
+            ' date that ImportTmpBPAMERS_Staging stages, which is not here: none (the rating agency and rating the screen shows).
+            Dim result As New DataTable("GetMissingBPAMRatings")
+            result.Columns.Add("RatingAgency", GetType(String))
+            result.Columns.Add("Rating", GetType(String))
+            Return result
         End Function
 
         Public Function GetModelPortfolioFundDetail(ByVal qFundCode As String) As DsProGenFo.ModelPortfolioFundDetailsDataTable Implements IRadarPortFolioService.GetModelPortfolioFundDetail
@@ -755,7 +804,9 @@ Namespace Services
         End Function
 
         Public Function UpdateIRBMNo(ByVal res As String) As String Implements IRadarPortFolioService.UpdateIRBMNo
-            Return "Success"
+            ' A plain stand-in: the IRBM numbers of the e-invoices sent come in the response of the tax authority's
+            ' e-invoice portal, an outside system that is not here; the answer says that none was read.
+            Return "No response from the IRBM e-invoice portal: no IRBM number was updated."
         End Function
 
         Public Sub UpdateMstFromSPPIHst(ByVal DtDate As Date) Implements IRadarPortFolioService.UpdateMstFromSPPIHst

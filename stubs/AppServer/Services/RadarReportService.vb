@@ -152,15 +152,19 @@ Namespace Services
         End Sub
 
         ''' <summary>
-        ''' The user-defined reports (the report wizard's saved templates): name, title, report type and
-        ''' the type's description. Viewers and editors are not told apart here: both lists hold every report.
+        ''' The user-defined reports (the report wizard's saved templates) the signed-in user may edit ("EDIT": the
+        ''' report's EditorList names him) or view (else its ViewerList), a report whose list names nobody yet
+        ''' being open to all: name, title, report type and the type's description.
         ''' </summary>
         Public Function GetUserDefinedReportList(ByVal edit As String) As DataTable Implements IRadarReportService.GetUserDefinedReportList
             Dim result As New DataTable("GetUserDefinedReportList")
             For Each name As String In {"vaRptName", "vaRptTitle", "qRptType", "vaDesc"}
                 result.Columns.Add(name, GetType(String))
             Next
+            Dim listColumn As String = If(UCase(edit) = "EDIT", "EditorList", "ViewerList")
             For Each row As DataRow In Table("aaAAARptWizardTemplateSave").Rows
+                Dim users As String = If(row.Table.Columns.Contains(listColumn), If(Text(row(listColumn)), ""), "")
+                If users <> "" AndAlso Not users.Split("|"c).Any(Function(u) Same(u, SignIn.LastUser())) Then Continue For
                 Dim rptType As Object = If(row.Table.Columns.Contains("qRptType"), row("qRptType"), DBNull.Value)
                 result.Rows.Add(Text(row("vaRptName")), If(row.Table.Columns.Contains("vaRptTitle"), Text(row("vaRptTitle")), ""), Text(rptType), Desc("vaDesc", "aaAAARptTypeSDF", "qRptType", Text(rptType)))
             Next
@@ -174,7 +178,28 @@ Namespace Services
         End Sub
 
         Public Function GetReportWizardTreeWithPermission(ByVal u_id As String) As dsClReportWizard._ReportWizardTreeDataTable Implements IRadarReportService.GetReportWizardTreeWithPermission
-            Return Rows(New dsClReportWizard._ReportWizardTreeDataTable)
+            Return PermittedTree(u_id)
+        End Function
+
+        ''' <summary>
+        ''' The report tree the user may open: each report (AWT_AW_ID, the report's ID) that one of the user's roles is
+        ''' allowed (_User_Role_ReportPermission), with the folders above it.
+        ''' </summary>
+        Private Shared Function PermittedTree(ByVal userId As String) As dsClReportWizard._ReportWizardTreeDataTable
+            Dim roles As String() = Table("_User_UserRole").Select().Where(Function(r) Same(r("U_ID"), userId)).Select(Function(r) Text(r("qRoleID"))).ToArray()
+            Dim allowed As DataRow() = Table("_User_Role_ReportPermission").Select().Where(Function(r) roles.Any(Function(role) Matches(r, {"qRoleID", role, "IsAllowed", True}))).ToArray()
+            Dim tree As dsClReportWizard._ReportWizardTreeDataTable = Rows(New dsClReportWizard._ReportWizardTreeDataTable)
+            Dim kept As New HashSet(Of Integer)
+            For Each report As DataRow In tree.Select().Where(Function(r) Text(r("AWT_AW_ID")) <> "0" AndAlso allowed.Any(Function(a) Same(a("qRepID"), r("AWT_AW_ID"))))
+                Dim node As DataRow = report
+                While node IsNot Nothing AndAlso kept.Add(CInt(node("AWT_ID")))
+                    node = tree.Select().FirstOrDefault(Function(r) CInt(r("AWT_ID")) = CInt(node("AWT_AWT_ID")))
+                End While
+            Next
+            For Each row As DataRow In tree.Select()
+                If Not kept.Contains(CInt(row("AWT_ID"))) Then tree.Rows.Remove(row)
+            Next
+            Return tree
         End Function
 
         ''' <summary>The support export jobs of this run, by job id (their workbooks are in the file store's SupportExport folder).</summary>
@@ -424,7 +449,7 @@ Namespace Services
         End Function
 
         Public Function GetDxReportTreeListWithPermission(ByVal u_id As String) As dsClReportWizard._ReportWizardTreeDataTable Implements IRadarReportService.GetDxReportTreeListWithPermission
-            Return Rows(New dsClReportWizard._ReportWizardTreeDataTable)
+            Return PermittedTree(u_id)
         End Function
 
         Public Function GetReportPathByRepID(ByVal crRSBrokerConfirmationAllTran As String) As String Implements IRadarReportService.GetReportPathByRepID

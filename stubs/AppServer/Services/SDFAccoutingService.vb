@@ -92,7 +92,8 @@ Namespace Services
         End Function
 
         Public Function GetGLChartByGLMapCode(ByVal arg0 As String) As dsSDFAccounting.BoAAAGLChartSdfDataTable Implements ISDFAccoutingService.GetGLChartByGLMapCode
-            Return Filtered(New dsSDFAccounting.BoAAAGLChartSdfDataTable)
+            ' The GL codes built on the map code (the map library's code and the product's, as the GL code screen builds them).
+            Return ListRows(New dsSDFAccounting.BoAAAGLChartSdfDataTable, "qGLCode", arg0 & "%")
         End Function
 
         Public Function GetGLChartForMJ(ByVal FundCode As String, ByVal Currency As String) As dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable Implements ISDFAccoutingService.GetGLChartForMJ
@@ -115,7 +116,7 @@ Namespace Services
         End Function
 
         Public Function GetPaymentModeLookUp(ByVal PayMode As String, ByVal Top As String) As dsSDFAccounting.paaAAAPaymentModeSdfLookUpDataTable Implements ISDFAccoutingService.GetPaymentModeLookUp
-            Return FilteredFrom("aaAAAPaymentModeSdf", New dsSDFAccounting.paaAAAPaymentModeSdfLookUpDataTable)
+            Return FilteredFrom("aaAAAPaymentModeSdf", New dsSDFAccounting.paaAAAPaymentModeSdfLookUpDataTable, "qPaymentModeID", PayMode & "%")
         End Function
 
         Public Function GetTempAccrualDateByFundGrpFeeNDate(ByVal FundGrp As String, ByVal FeeType As String, ByVal Startdate As Date, ByVal EndDate As Date) As dsSDFAccounting.BoAAAFeeAccrualTempTrnDataTable Implements ISDFAccoutingService.GetTempAccrualDateByFundGrpFeeNDate

@@ -35,7 +35,7 @@ Namespace Services
         End Function
 
         Public Function GetBoAAADiminutionPctTrnByDate(ByVal DtDate As Date) As dsSDFSystem.BoAAADiminutionPctTrnDataTable Implements ISDFSystemService.GetBoAAADiminutionPctTrnByDate
-            Return Filtered(New dsSDFSystem.BoAAADiminutionPctTrnDataTable)
+            Return Filtered(New dsSDFSystem.BoAAADiminutionPctTrnDataTable, "DiminutionDate", DtDate.Date)
         End Function
 
         Public Function GetBoAAADiminutionPctTrnByDateStock(ByVal DateValue As Date, ByVal Agency As String, ByVal Stage As Integer, ByVal Secured As Integer, ByVal iranking As Double) As dsSDFSystem.BoAAADiminutionPctTrnDataTable Implements ISDFSystemService.GetBoAAADiminutionPctTrnByDateStock

@@ -382,7 +382,9 @@ Namespace Services
         End Function
 
         Public Function GetFundGroupByDARUserID(ByVal U_ID As String) As dsSDFTran.aaAAAFundGrpSdfDataTable Implements ISDFTranService.GetFundGroupByDARUserID
-            Return Rows(New dsSDFTran.aaAAAFundGrpSdfDataTable)
+            ' The fund groups the user is not given yet (_User_UserFundGrp), those the access screen offers to add.
+            Dim given As DataRow() = Table("_User_UserFundGrp").Select().Where(Function(r) Same(r("U_ID"), U_ID)).ToArray()
+            Return RowsWhere(New dsSDFTran.aaAAAFundGrpSdfDataTable, Function(group) Not given.Any(Function(r) Same(r("qFundGrpCode"), group("qFundGrpCode"))))
         End Function
 
         Public Function GetSecurityByInactive99() As dsSDFTran.aaAAASecuritySdfDataTable Implements ISDFTranService.GetSecurityByInactive99
