@@ -239,7 +239,8 @@ Public Class IntegrationAndFeeScreensTests
     End Sub
 
     ' PORTFOLIO > Generate E-Invoice: an enquiry with nothing to invoice says so; Generate without
-    ' the file path set up asks for it, and with it set finds nothing selected.
+    ' the file path set up asks for it, and with it set finds nothing selected; Response says that no
+    ' response of the tax authority's portal was read.
     <Fact>
     Public Sub EInvoiceEnquiryAndGenerateReportWhatIsMissing()
         SignIn()
@@ -258,9 +259,12 @@ Public Class IntegrationAndFeeScreensTests
                                                       Finally
                                                           AppServer.Store.Delete("_Setting", "S_Name", "EInvFilePath")
                                                       End Try
+                                                      Assert.Equal("Record Not found", Messages.Last())
+                                                      Press(ucEInvoice, "BtnResponse")
                                                   End Sub)
         Assert.Equal({"No record found for the selected criteria.", "Please insert the path to setting before proceed."}, withoutPath.ToArray())
-        Assert.Equal("Record Not found", Messages.Last())
+        ' The portal's response (the IRBM numbers) is an outside system's: the screen says none was read.
+        Assert.Equal("No response from the IRBM e-invoice portal: no IRBM number was updated.", Messages.Last())
     End Sub
 
     ' PORTFOLIO > Integration: Bloomberg AIM: each feed shows its last logged run; a reverse repo

@@ -55,7 +55,7 @@ Public Class PlatformServiceScreensTests
                                                                        Node(pages, "ItemName", "Change Password").Checked = True
                                                                        Dim reports As TreeList = Find(Of TreeList)(frm, "treeListReportPermission")
                                                                        Node(reports, "RepDesc", "Fund Holding").Checked = True
-                                                                       Node(reports, "RepDesc", "Excel Daily").Checked = True
+                                                                       Node(reports, "RepDesc", "Fund Valuation Sheet").Checked = True
                                                                        Press(frm, "BtnSave")
                                                                        newRoleMessages = Messages.ToArray()
                                                                    End Sub)
@@ -73,10 +73,10 @@ Public Class PlatformServiceScreensTests
         Assert.Equal({"Role ID ADMIN" & MYLanguage.Str_AlreadyExist, MYLanguage.Str_SuccessfullySaved}, newRoleMessages)
         Assert.Single(StoreRows("_UserRole", "qRoleID", role))
         Assert.Equal({"BtnBankAcc", "BtnChangePassword"}, StoreRows("_User_RolePermission", "qRoleID", role).Select(Function(r) CStr(r("qItemID"))).OrderBy(Function(s) s).ToArray())
-        Assert.Equal({"CR101", "XL201"}, StoreRows("_User_Role_ReportPermission", "qRoleID", role, "IsAllowed", "True").Select(Function(r) CStr(r("qRepID"))).OrderBy(Function(s) s).ToArray())
-        Assert.Single(StoreRows("_User_Role_ReportPermission", "qRoleID", role, "qRepID", "CR102", "IsAllowed", "False"))
+        Assert.Equal({"101", "201"}, StoreRows("_User_Role_ReportPermission", "qRoleID", role, "IsAllowed", "True").Select(Function(r) CStr(r("qRepID"))).OrderBy(Function(s) s).ToArray())
+        Assert.Single(StoreRows("_User_Role_ReportPermission", "qRoleID", role, "qRepID", "102", "IsAllowed", "False"))
         Assert.Equal({"Change Password", "PORTFOLIO - Bank Accounts"}, ticked.OrderBy(Function(s) s).ToArray())
-        Assert.Equal({"Excel Daily", "Fund Holding"}, reportsTicked.OrderBy(Function(s) s).ToArray())
+        Assert.Equal({"Fund Holding", "Fund Valuation Sheet"}, reportsTicked.OrderBy(Function(s) s).ToArray())
     End Sub
 
     ' Role Management's Delete answered Yes removes the role with its users' links and page
@@ -130,13 +130,14 @@ Public Class PlatformServiceScreensTests
 
     ' PORTFOLIO > Diminution Percentage: Add New opens the entry, which needs its agency; the entry
     ' saved (CALSAVOSystemService) is listed, and an entry for the same date, agency, stage, secured
-    ' and rank changes that row's rates instead of adding another.
+    ' and rank changes that row's rates instead of adding another. Search lists the rates of the date
+    ' chosen (3 Jan 2026: rank 2's).
     <Fact>
     Public Sub DiminutionPercentageEntryIsListedAndTheSameKeysUpdateItsRates()
         SignIn()
         Dim agency As String = Unique("AG")
         Dim refused As Boolean = False
-        Dim listed As DataTable = Nothing
+        Dim listed As DataTable = Nothing, ofJanuary3 As DataTable = Nothing
         Dim frmDiminution As FormDiminutionPct = New FormDiminutionPct()
         OpenDialog(frmDiminution, Sub()
                                       WhenShown(Of FormDiminutionPctEntry)(Sub(entry)
@@ -162,6 +163,9 @@ Public Class PlatformServiceScreensTests
                                                                            End Sub)
                                       Press(frmDiminution, "BtnAddNew")
                                       listed = CType(Find(Of GridControl)(frmDiminution, "GridData").DataSource, DataTable)
+                                      Find(Of DateEdit)(frmDiminution, "DtDate").DateTime = New Date(2026, 1, 3)
+                                      Press(frmDiminution, "BtnSearch")
+                                      ofJanuary3 = CType(Find(Of GridControl)(frmDiminution, "GridData").DataSource, DataTable)
                                   End Sub)
         Assert.True(refused)
         Dim mine As DataRow() = listed.Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("Agency")) = agency).ToArray()
@@ -171,6 +175,7 @@ Public Class PlatformServiceScreensTests
         Dim stored As DataRow = StoreRows("BoAAADiminutionPctTrn", "Agency", agency).Single()
         Assert.Equal("2", Convert.ToString(stored("Stage")))
         Assert.Equal("admin", Convert.ToString(stored("KeyInBy")))
+        Assert.Equal({"2"}, ofJanuary3.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qRank"))).ToArray())
     End Sub
 
     ' The corporate principal's New Director (FormFundPrincipal's btnNewDirector): a director needs a

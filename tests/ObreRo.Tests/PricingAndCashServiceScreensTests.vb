@@ -370,7 +370,8 @@ Public Class PricingAndCashServiceScreensTests
     ' journals: the pending journals of the date are listed; one keyed in by the approver is refused,
     ' another is approved (on the server) and leaves the pending list. The bond and equity deals listed
     ' are those traded on the date; a bond deal approved leaves the list. The cash deals and the UTF orders
-    ' traded on a date are listed by their class, those approved already shown approved.
+    ' traded on a date are listed by their class, those approved already shown approved; the fund expense
+    ' payments of a date waiting to be uploaded or cancelled, by theirs.
     <Fact>
     Public Sub ManualJournalIsApprovedAndLeavesThePendingList()
         SignIn()
@@ -381,6 +382,7 @@ Public Class PricingAndCashServiceScreensTests
         Dim januaryJournals As List(Of String) = Nothing, equityDeals As List(Of String) = Nothing
         Dim bondDeals As New List(Of String), bondDealsAfter As New List(Of String)
         Dim januaryUtf As List(Of String) = Nothing, januaryUtfApproved As Boolean = False, januaryMessages As String() = Nothing
+        Dim expenses As List(Of String) = Nothing
         Dim Shown = Function() Enumerable.Range(0, uc.GridViewTran.RowCount).Select(Function(i) CStr(uc.GridViewTran.GetRowCellValue(i, "DealID"))).ToList()
         OpenTab(uc, "Transaction Approval", Sub()
                                                 uc.DtBizDate.DateTime = New Date(2026, 12, 21)
@@ -431,6 +433,10 @@ Public Class PricingAndCashServiceScreensTests
                                                 januaryUtf = ListedIn(uc.GridTran, "DealID")
                                                 januaryUtfApproved = CBool(uc.GridViewTran.GetRowCellValue(januaryUtf.IndexOf("UTF260102001"), "Approved"))
                                                 januaryMessages = Messages.Skip(seen).ToArray()
+                                                ' The fund expense payments of 18 Dec 2026 waiting for approval (class FUND EXPENSES).
+                                                uc.DtBizDate.DateTime = New Date(2026, 12, 18)
+                                                uc.CmbCAClass.SelectedIndex = 7
+                                                expenses = Shown().Select(Function(d) d & "|" & CStr(uc.GridViewTran.GetRowCellValue(Shown().IndexOf(d), "AppStatus"))).ToList()
                                             End Sub)
         Assert.Equal(New String() {"JVH14A", "JVH14A", "JVH14B", "JVH14B"}, pending.OrderBy(Function(j) j).ToArray())
         Assert.Contains("Dealer ID must be different with Approver ID", Messages)
@@ -450,6 +456,7 @@ Public Class PricingAndCashServiceScreensTests
         Assert.Empty(januaryMessages)
         Assert.Contains("UTF260102001", januaryUtf)
         Assert.True(januaryUtfApproved)
+        Assert.Equal({"EXPE61001|Pending Upload", "EXPE61002|Pending Cancel"}, expenses.OrderBy(Function(d) d).ToArray())
         Dim journals As DataRow() = AppServer.Store.Table("BoAAAManualJournalTrn").Select("JournalID IN ('JVH14A', 'JVH14B')")
         Assert.All(journals, Sub(r) Assert.Equal(If(CStr(r("JournalID")) = "JVH14B", "A", "P"), CStr(r("ApprovalStatus"))))
     End Sub

@@ -275,8 +275,8 @@ Public Class ScreensOfPiece10Tests
         Assert.Equal({"Bond ratings imported for 20-Nov-2026."}, Messages)
     End Sub
 
-    ' PORTFOLIO > Data Access Management: New gives a user a fund group (listed after), Remove takes
-    ' it off again; ticking Enable stores the DARFundGrp setting.
+    ' PORTFOLIO > Data Access Management: New gives a user a fund group (listed after, and offered no
+    ' more), Remove takes it off again; ticking Enable stores the DARFundGrp setting.
     <Fact>
     Public Sub DataAccessManagementAssignsAFundGroupToAUser()
         SignIn()
@@ -284,15 +284,18 @@ Public Class ScreensOfPiece10Tests
         AppServer.Store.Table("_User_UserFundGrp").AcceptChanges()
         Dim myUc As New UcUserFundGrpList
         Dim listed As List(Of String) = Nothing, selectedInForm As List(Of String) = Nothing, afterRemove As List(Of String) = Nothing
+        Dim offeredBefore As List(Of String) = Nothing, offeredAfter As List(Of String) = Nothing
         Dim enabled As String = Nothing, disabled As String = Nothing
         OpenTab(myUc, "Data Access Management", Sub()
                                                    Dim grid = Find(Of GridControl)(myUc, "GridData")
                                                    WhenShown(Of FormUserFundGrp)(Sub(f)
                                                                                      Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbUser").SetMyValue("newuser")
                                                                                      Dim groups = Find(Of GridControl)(f, "GridFundGrp")
+                                                                                     offeredBefore = ListedIn(groups, "qFundGrpCode")
                                                                                      CType(groups.MainView, GridView).FocusedRowHandle = ListedIn(groups, "qFundGrpCode").IndexOf("GRP02")
                                                                                      Press(f, "BtnAdd")
                                                                                      selectedInForm = ListedIn(Find(Of GridControl)(f, "GridFundGrpSelected"), "qFundGrpCode")
+                                                                                     offeredAfter = ListedIn(groups, "qFundGrpCode")
                                                                                  End Sub)
                                                    Find(Of ToolStrip)(myUc, "ToolStripMain").Items("BtnNew").PerformClick()
                                                    listed = CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) CStr(r("U_ID")) = "newuser").Select(Function(r) CStr(r("qFundGrpCode"))).ToList()
@@ -310,6 +313,10 @@ Public Class ScreensOfPiece10Tests
                                                End Sub)
         Assert.Empty(Messages)
         Assert.Equal({"GRP02"}, selectedInForm)
+        ' The groups offered are those the user is not given yet.
+        Assert.Contains("GRP02", offeredBefore)
+        Assert.DoesNotContain("GRP02", offeredAfter)
+        Assert.Equal(offeredBefore.Where(Function(g) g <> "GRP02"), offeredAfter)
         Assert.Equal({"GRP02"}, listed)
         Assert.Empty(afterRemove)
         Assert.Null(StoreRow("_User_UserFundGrp", "U_ID", "newuser"))

@@ -207,7 +207,8 @@ Public Class ScreensOfPiece5Tests
     End Function
 
     ' REPORT > Crystal Reports: the report tree the user may open is built from the report wizard tree,
-    ' roots (parent 0) with their reports under them, each report's tag its report id. Fund Holding,
+    ' roots (parent 0) with their reports under them, each report's tag its report id (not Fund
+    ' Performance, 103, which only the auditors' role may open). Fund Holding,
     ' double-clicked, asks for its parameters and previews its layout (in the program's report folder)
     ' with the values entered.
     <Fact>
@@ -263,7 +264,7 @@ Public Class ScreensOfPiece5Tests
         Assert.Equal(IO.File.ReadAllBytes("Report/Fund Valuation Sheet.xlsx"), IO.File.ReadAllBytes(IO.Path.Combine(localReports, "Fund Valuation Sheet.xlsx").Replace("\"c, "/"c)))
     End Sub
     ' REPORT > User Report: the user-defined reports are listed under their report type, each type once,
-    ' reports by name within it. Daily Cash Balance, double-clicked, asks for its fund and date and
+    ' reports by name within it (not UDR_HOLD_NEWUSER, which only newuser may view). Daily Cash Balance, double-clicked, asks for its fund and date and
     ' previews the fund's cash flows settled by that date (the SQL the server answers), in amounts of the
     ' fund's cash; Holdings by
     ' Sector previews each holding with its stock's market sector.

@@ -337,6 +337,8 @@ Public Class ScreensOfPiece8Tests
                                      Dim titles As List(Of String) = CType(tree.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("AWT_Title"))).ToList()
                                      Assert.Contains("Daily Reports", titles)
                                      Assert.Contains("Fund Holding", titles)
+                                     ' Fund Performance is open to the auditors' role only.
+                                     Assert.DoesNotContain("Fund Performance", titles)
                                  End Sub)
     End Sub
 
@@ -549,6 +551,11 @@ Public Class ScreensOfPiece8Tests
                             Press(frmTemp, "BtnSPPIPassFailReport")
                             Assert.Equal(New String() {"BORD2031", "MGS2030"}, ofDay)
                             Assert.Equal(New String() {"BORD2031"}, failed)
+                            ' The ECL diminution report of that day: the two bonds' diminution.
+                            Dim diminution As String() = Nothing
+                            WhenShown(Of FormSPPIECLDiminutionReport)(Sub(report) diminution = CType(Find(Of GridControl)(report, "GridData").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("qStockCode").ToString() & "|" & r("Diminution").ToString()).OrderBy(Function(c) c).ToArray())
+                            Press(frmTemp, "BtnECLReport")
+                            Assert.Equal(New String() {"BORD2031|14.60", "MGS2030|1.80"}, diminution)
                         End Sub)
     End Sub
 
@@ -695,18 +702,24 @@ Public Class ScreensOfPiece8Tests
 
     ' ---- Portfolio: integrations ----
 
+    ' The last run shown is the export of the positions of the date the screen offers (the last business
+    ' date): an export of 31 March 2026 is not it.
     <Fact>
     Public Sub BlackRockAladdinExportsThePositionsHeldOnTheDateAndShowsTheLastRun()
         SignIn()
         Dim frmTemp As New FormBlackRockAladdin
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ObreRo-AppServer", "Aladdin", "POS_20260331.csv")
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "ObreRo-AppServer", "Aladdin")
+        Dim file As String = IO.Path.Combine(folder, "POS_20260331.csv")
         If IO.File.Exists(file) Then IO.File.Delete(file)
         Dialog(frmTemp, Sub()
+                            Dim offered As Date = Find(Of DateEdit)(frmTemp, "DtBizDate").DateTime
                             Find(Of DateEdit)(frmTemp, "DtBizDate").DateTime = New Date(2026, 3, 31)
                             Press(frmTemp, "BtnOutDailyPosition")
                             Assert.Contains("IMS-Aladdin Position File Exported.", Messages)
                             Dim lastRun As Control = Find(Of Control)(frmTemp, "LblAladdinLastRunTime")
-                            Assert.Contains(file, lastRun.Text)
+                            Assert.DoesNotContain(file, lastRun.Text)
+                            Press(frmTemp, "BtnOutDailyPosition")
+                            Assert.Contains(IO.Path.Combine(folder, "POS_" & offered.ToString("yyyyMMdd") & ".csv"), lastRun.Text)
                             Assert.Equal(System.Drawing.Color.Green, lastRun.ForeColor)
                         End Sub)
         Dim lines As String() = IO.File.ReadAllLines(file)

@@ -8,12 +8,15 @@ Imports ObreRo
 Public Class SqlTextScreensTests
 
     ' PORTFOLIO > Setting > Enquiry, by data source: the funds (the sample data source) meeting the
-    ' condition typed in the filter editor are listed, a page of the paging procedure.
+    ' condition typed in the filter editor are listed, a page of the paging procedure. Saved as a
+    ' template under an ID that a template has (FUNDS01) it is refused; under a new ID it is stored.
     <Fact>
     Public Sub EnquiryListsTheRowsOfTheTableMeetingTheConditionTyped()
         SignIn()
         Dim oUC As New UcRPEnquiry
         Dim listed As List(Of String) = Nothing
+        Dim template As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpperInvariant()
+        Dim refused As String() = Nothing
         OpenTab(oUC, "Enquiry Screen",
                 Sub()
                     Find(Of DevExpress.XtraEditors.ComboBoxEdit)(oUC, "CmbSelectType").SelectedIndex = 1
@@ -36,8 +39,18 @@ Public Class SqlTextScreensTests
                         Threading.Thread.Sleep(20)
                     End While
                     listed = ListedIn(grid, "qFundCode")
+                    oUC.txtDescription.Text = "Fund 02"
+                    oUC.txtTemplateID.Text = "FUNDS01"
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(oUC, "btnSave")
+                    refused = Messages.ToArray()
+                    oUC.txtTemplateID.Text = template
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(oUC, "btnSave")
                 End Sub)
         Assert.Equal({"FUND02"}, listed.ToArray())
+        Assert.Contains(MainMdl.MYLanguage.Str_RecordExist, refused)
+        Assert.Single(AppServer.Store.Table("aaAAASqlEnqSdf").Select("qEnqScriptID = '" & template & "'"))
     End Sub
 
     ' PORTFOLIO > Setting > General SDF Wizard > Country: a country added through the record form (New)

@@ -1,0 +1,189 @@
+Imports System.Reflection
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+
+' Issue 61 part 9 (helper E): server stand-in operations that answered the same whatever they were asked,
+' each through a screen that shows their answer.
+Public Class Jobs61ETests
+
+    Private Shared Sub Leave(ByVal editor As Control)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(editor, {EventArgs.Empty})
+    End Sub
+
+    ' Types text into a look-up editor and leaves it (a value its list lacks goes to ProcessNewValue).
+    Private Shared Sub TypeInto(ByVal editor As LookUpEdit, ByVal text As String)
+        editor.Controls.OfType(Of ComboBox)().First().Text = text
+        GetType(LookUpEditBase).GetMethod("CommitText", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(editor, Nothing)
+    End Sub
+
+    Private Shared Function Listed(ByVal editor As LookUpEdit, ByVal column As String) As String()
+        Return CType(editor.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) Convert.ToString(r(column))).ToArray()
+    End Function
+
+    ' PORTFOLIO > Setting > General SDF Wizard > Currency, New: the country look-up (a look-up field of its
+    ' own choices) offers the choices stored for that field.
+    <Fact>
+    Public Sub CurrencyRecordOffersTheCountryChoicesOfItsField()
+        SignIn()
+        Dim oUC As New UC_SDF
+        Dim countries As String() = Nothing
+        OpenTab(oUC, "General SDF Wizard",
+                Sub()
+                    Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
+                    Dim currency As TreeNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Currency")
+                    GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(currency, MouseButtons.Left, 2, 0, 0)})
+                    Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                    WhenShown(Of FormRecord)(Sub(record) countries = Listed(Find(Of LookUpEdit)(record, "Ctrl_qCountryID"), "AWO_Value"))
+                    wizard.BtnNew.PerformClick()
+                End Sub)
+        Assert.Equal({"MY", "SG", "US", "GB", "DE", "JP"}, countries)
+    End Sub
+
+    ' PORTFOLIO > Integration: Bloomberg AIM, Import Report: the trades uploaded on the business date chosen.
+    <Fact>
+    Public Sub BloombergAimImportReportListsTheTradesUploadedOnTheDate()
+        SignIn()
+        Dim report As New FormBloombergAIMReport
+        Dim onDay As List(Of String) = Nothing, dayBefore As List(Of String) = Nothing
+        OpenDialog(report, Sub()
+                               Dim bizDate As DateEdit = Find(Of DateEdit)(report, "DtBizDate")
+                               Dim grid As GridControl = Find(Of GridControl)(report, "GridData")
+                               bizDate.DateTime = New Date(2026, 12, 15)
+                               Leave(bizDate)
+                               onDay = ListedIn(grid, "TransactionNumber")
+                               bizDate.DateTime = New Date(2026, 12, 14)
+                               Leave(bizDate)
+                               dayBefore = ListedIn(grid, "TransactionNumber")
+                           End Sub)
+        Assert.Equal({"AIM1001", "AIM1002"}, onDay.ToArray())
+        Assert.Equal({"AIM0991"}, dayBefore.ToArray())
+    End Sub
+
+    ' PORTFOLIO > Integration: Bloomberg AIM (company KB's screen): the count of imported trades left as
+    ' exceptions.
+    <Fact>
+    Public Sub BloombergAimFennodexCountsTheImportExceptions()
+        SignIn()
+        Dim frmTemp As New FormBloombergAIM_FENNODEX
+        Dim shown As String = Nothing
+        OpenDialog(frmTemp, Sub() shown = Find(Of Control)(frmTemp, "LblMMException").Text)
+        Assert.Equal("No of exception:  2 Transaction(s)", shown)
+    End Sub
+
+    ' Daily Cycle Processes (SOD/EOD screen): the custodian import's last run is the one of the business date;
+    ' a run of the day before shows none.
+    <Fact>
+    Public Sub SodEodShowsTheCustodianImportRunOfTheBusinessDate()
+        SignIn()
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate()
+        Dim dayBefore As String = Nothing, onDay As String = Nothing
+        AppServer.Store.Insert("aaAAAAuditLog", "ActionType", "INSERT", "Module", "CYBERBOS", "U_ID", "admin", "ActionDate", bizDate.AddHours(-6))
+        Try
+            Dim first As New UCRPSODEODScr("SODEOD")
+            OpenTab(first, "SOD/EOD", Sub() dayBefore = Find(Of Control)(first, "LblCustLastRunTime").Text)
+            AppServer.Store.Insert("aaAAAAuditLog", "ActionType", "INSERT", "Module", "CYBERBOS", "U_ID", "admin", "ActionDate", bizDate.AddHours(9.25))
+            Dim again As New UCRPSODEODScr("SODEOD")
+            OpenTab(again, "SOD/EOD", Sub() onDay = Find(Of Control)(again, "LblCustLastRunTime").Text)
+        Finally
+            AppServer.Store.Delete("aaAAAAuditLog", "Module", "CYBERBOS")
+        End Try
+        Assert.Equal("-", dayBefore)
+        Assert.Equal(CStr(bizDate.AddHours(9.25)), onDay)
+    End Sub
+
+    ' BOND > Order, Instruction: the instruction ticked in the list (INSE61002, FUND02's 500,000 BORD2031)
+    ' is the one loaded, not the first stored.
+    <Fact>
+    Public Sub BondOrderLoadsTheInstructionTicked()
+        SignIn()
+        Dim UC As New ObreRo.UCRBBondOrder
+        Dim loaded As String = Nothing
+        OpenTab(UC, "Bond Order Screen", Sub()
+                                             WhenShown(Of FormInstructionList)(Sub(list)
+                                                                                   Dim instructions As DataTable = CType(Find(Of GridControl)(list, "Grid_Data").DataSource, DataTable)
+                                                                                   instructions.Select("qInstructionID = 'INSE61002'")(0)("Select") = True
+                                                                                   Press(list, "BtnOK")
+                                                                               End Sub)
+                                             Press(UC, "btnInstruction")
+                                             Dim view As GridView = ViewOf(UC, "gcBondPurchase")
+                                             loaded = String.Join("|", view.GetRowCellValue(0, "InstructionID"), view.GetRowCellValue(0, "qFundCode"), CDbl(view.GetRowCellValue(0, "AllocateUnit")), view.GetRowCellValue(1, "InstructionID"))
+                                         End Sub)
+        Assert.Equal("INSE61002|FUND02|500000|", loaded)
+    End Sub
+
+    ' PORTFOLIO > GST Service Payment, List: each fund's GST (the payment type's GST GL) and service amount
+    ' (its service GL, 6100-100 and 6100-200) on November's last trial balance.
+    <Fact>
+    Public Sub GstServicePaymentListsEachFundsAmountsOfTheMonth()
+        SignIn()
+        Dim uc As New UcRPGSTServicePayment
+        Dim listed As List(Of String) = Nothing
+        OpenTab(uc, "GST Service Payment", Sub()
+                                               uc.dtMainMonth.EditValue = New Date(2026, 11, 16)
+                                               uc.cmbMainPmtType.SetMyValue("MGTFEE")
+                                               uc.btnMainList.PerformClick()
+                                               listed = Enumerable.Range(0, uc.GvMainGST.RowCount).Select(Function(i) String.Join("|", uc.GvMainGST.GetRowCellValue(i, "qFundCode"), CDate(uc.GvMainGST.GetRowCellValue(i, "TBDate")).ToString("yyyy-MM-dd"), CDbl(uc.GvMainGST.GetRowCellValue(i, "GST")), CDbl(uc.GvMainGST.GetRowCellValue(i, "Serv")))).ToList()
+                                           End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"FUND01|2026-11-30|1800|30000", "FUND02|2026-11-30|720|12000"}, listed.OrderBy(Function(s) s).ToArray())
+    End Sub
+
+    ' PORTFOLIO > Investor Event: the group ID typed lists that group only, and leaving it shows that group's
+    ' events (Tenaga's AGM of EVG0002), not every group's.
+    <Fact>
+    Public Sub InvestorEventShowsTheGroupTyped()
+        SignIn()
+        Dim uc As New UCRPInvEvent
+        Dim offered As String() = Nothing, events As List(Of String) = Nothing, groupName As String = Nothing
+        OpenTab(uc, "Investor Event", Sub()
+                                          Dim group As LookUpEdit = Find(Of LookUpEdit)(uc, "cmbEvtGrpID")
+                                          TypeInto(group, "EVG0002")
+                                          offered = Listed(group, "qEventGroupID")
+                                          group.EditValue = "EVG0002"
+                                          Leave(group)
+                                          events = ListedIn(Find(Of GridControl)(uc, "gcPrice"), "qEventMainID")
+                                          groupName = Find(Of TextEdit)(uc, "txtEventGrpName").Text
+                                      End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"EVG0002"}, offered)
+        Assert.Equal({"EVM0003"}, events.ToArray())
+        Assert.Equal("Tenaga general meetings", groupName)
+    End Sub
+
+    ' The GL code screen: the trade debtor code typed is checked against the codes of its map code (200), and
+    ' the trade creditor list offers those of 300 (but 300400).
+    <Fact>
+    Public Sub GLCodeScreenOffersTheCodesOfEachMapCode()
+        SignIn()
+        Dim uc As New UcRPGLCodeSdf
+        Dim refused As System.Drawing.Color, accepted As System.Drawing.Color, creditors As String() = Nothing
+        OpenTab(uc, "GL Code", Sub()
+                                   Dim debtor As TextEdit = Find(Of TextEdit)(uc, "txtTrDebt")
+                                   debtor.Text = "300100"
+                                   refused = debtor.Properties.Appearance.BackColor
+                                   debtor.Text = "200200"
+                                   accepted = debtor.Properties.Appearance.BackColor
+                                   PickFromList(uc, "cmbTrCred", Nothing, DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                   creditors = Listed(Find(Of LookUpEdit)(uc, "cmbTrCred"), "qGLCode")
+                               End Sub)
+        Assert.Equal(System.Drawing.Color.OrangeRed, refused)
+        Assert.NotEqual(System.Drawing.Color.OrangeRed, accepted)
+        Assert.Equal({"300100"}, creditors)
+    End Sub
+
+    ' PORTFOLIO > Settlement: the payment mode typed lists the modes it starts.
+    <Fact>
+    Public Sub SettlementPaymentModeTypedListsThatMode()
+        SignIn()
+        Dim oUC As New UcRPSimpleSettlement
+        Dim modes As String() = Nothing
+        OpenTab(oUC, "Settlement", Sub()
+                                       Dim payMode As LookUpEdit = Find(Of LookUpEdit)(oUC, "cmbPayMode")
+                                       TypeInto(payMode, "PAYMEN02")
+                                       modes = Listed(payMode, "qPaymentModeID")
+                                   End Sub)
+        Assert.Equal({"PAYMEN02"}, modes)
+    End Sub
+
+End Class
