@@ -112,8 +112,9 @@ Public Class Jobs61ETests
         Assert.Equal("INSE61002|FUND02|500000|", loaded)
     End Sub
 
-    ' PORTFOLIO > GST Service Payment, List: each fund's GST (the payment type's GST GL) and service amount
-    ' (its service GL, 6100-100 and 6100-200) on November's last trial balance.
+    ' PORTFOLIO > GST Service Payment, List (on the auto upload page, which the screen keeps hidden): each
+    ' fund's GST (the payment type's GST GL) and service amount (its service GL, 6100-100 and 6100-200) on
+    ' November's last trial balance.
     <Fact>
     Public Sub GstServicePaymentListsEachFundsAmountsOfTheMonth()
         SignIn()

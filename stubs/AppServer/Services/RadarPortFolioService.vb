@@ -298,15 +298,17 @@ Namespace Services
         Public Function GetFundExpenses4TranApproval(ByVal DtBizDate As Date, ByVal GetBoBizDate As Date, ByVal BaseCurrencyCountryCode As String, ByVal Site As String) As DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable Implements IRadarPortFolioService.GetFundExpenses4TranApproval
             ' The fund expense payments of the date chosen that wait for approval: to upload (UploadFlag AT) or
             ' to cancel (AC), as the fund expenses payment screen saves them when the company approves them;
-            ' each with its fund's cash available (as GetFundCashAvailable answers it).
+            ' each with its fund's name and cash available (as GetFundCashAvailable answers it).
             Dim result As New DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable
             result.TableName = "BoAAAExpPaymentTrn"
             ListRows(result)
             result.TableName = "sp_GetFundExpenses4TranApproval"
+            If Not result.Columns.Contains("FundName") Then result.Columns.Add("FundName", GetType(String))
             For Each row As DataRow In result.Select()
                 If Not (Same(row("UploadFlag"), "AT") OrElse Same(row("UploadFlag"), "AC")) OrElse Not InRange(row, "PaymentDate", DtBizDate, DtBizDate) Then
                     result.Rows.Remove(row)
                 Else
+                    row("FundName") = Desc("FundName", "aaAAAFundSdf", "qFundCode", row("qFundCode"))
                     row("CashAvailable") = Text(SumOf("sp_GenRCSODCashAvailable", "CashAvailable", "qFundCode", Text(row("qFundCode"))))
                 End If
             Next
