@@ -100,7 +100,7 @@ Namespace Services
         End Function
 
         Public Function FENNODEX_GetImportedTransactionProcessFlagX() As DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable Implements IRadarPortFolioService.FENNODEX_GetImportedTransactionProcessFlagX
-            Return ListRows(New DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable)
+            Return ListRows(New DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable, "ProcessFlag", "X")
         End Function
 
         Public Function FENNODEX_GetImportedTransactionProcessFlagX_Count() As Integer Implements IRadarPortFolioService.FENNODEX_GetImportedTransactionProcessFlagX_Count
