@@ -96,7 +96,7 @@ Public Class Jobs51BTests
     Public Sub ForwardDealReversedLeavesTheHoldingList()
         SignIn()
         Dim master As String = "FWD51B" & DateTime.Now.Ticks, group As String = "FWG51B" & DateTime.Now.Ticks
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", master, "ParcelID", master, "qFundCode", "FUND01", "qStockCode", "FWD*USD*MYR*CUST01", "qProductType", "FWD", "qTrnCode", "WO",
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", master, "ParcelID", master, "qFundCode", "FUND01", "qStockCode", "DCF*USD*MYR*CUST01", "qProductType", "FWD", "qTrnCode", "WO",
                                "qCPCode", "CUST01", "qEventTrxID", group, "TradeDate", New Date(2026, 3, 2), "AccDate", New Date(2026, 3, 2), "PurchaseDate", New Date(2026, 3, 2), "PayDate", New Date(2026, 3, 4),
                                "MaturityDate", New Date(2027, 4, 15), "NCD", New Date(2027, 4, 13), "UnitFaceValue", -20000D, "TranPrice", 4.25D, "fRefPrice", 4.25D, "fTranRefPrice", 4.25D, "WSPrice", 4.25D,
                                "WSProfit", 0D, "WSSettledValue", 85000D, "SCNetProceed", 85000D, "SettCurrency", "MYR", "ContractNote", "CN" & master, "ValCode", "VAL01", "MasterBuyID", master,

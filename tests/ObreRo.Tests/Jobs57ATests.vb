@@ -125,7 +125,7 @@ Public Class Jobs57ATests
     Public Sub DerivativeFundViewListsTheForwardAndLinkedNoteOrders()
         SignIn()
         Dim forward As String = UniqueCode("J57F"), note As String = UniqueCode("J57L")
-        AppServer.Store.Insert("FoCurOrderTrn", "qCurTrnID", forward, "qFundCode", "FUND02", "qProductType", "FWD", "qStockCode", "FWD*USD*MYR*CUST01", "qTrnCode", "WO",
+        AppServer.Store.Insert("FoCurOrderTrn", "qCurTrnID", forward, "qFundCode", "FUND02", "qProductType", "FWD", "qStockCode", "DCF*USD*MYR*CUST01", "qTrnCode", "WO",
                                "TradeDate", New Date(2027, 2, 1), "DEV_MaturityDate", New Date(2027, 8, 2), "DEV_FaceValue", 75310, "RefPriceRetail", 4.15)
         AppServer.Store.Insert("FoLnkPositionTrn", "qLnkTrnID", note, "qFundCode", "FUND02", "qStockCode", "DLN*MYR*B01", "qDerType", "DLN", "qTrnCode", "LP",
                                "TradeDate", New Date(2027, 2, 1), "MaturityDate", New Date(2027, 5, 3), "PrincipalAmt", 40270, "SettleAmount", 40270, "StrikePrice", 4.3, "ExchgRateSF", 1)

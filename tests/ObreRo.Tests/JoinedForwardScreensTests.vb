@@ -35,7 +35,7 @@ Public Class JoinedForwardScreensTests
                                                                                                 Dim ids = ListedIn(grid, "qMasterID")
                                                                                                 Assert.Contains("FWDMSTJ2", ids)
                                                                                                 ' the currency forwards alone
-                                                                                                Assert.All(ListedIn(grid, "qStockCode"), Sub(c) Assert.StartsWith("FWD*", c))
+                                                                                                Assert.All(ListedIn(grid, "qStockCode"), Sub(c) Assert.StartsWith("DCF*", c))
                                                                                                 Focus(grid, ids.IndexOf("FWDMSTJ1"))
                                                                                                 Press(dialog, "BtnOK")
                                                                                             End Sub)
@@ -55,7 +55,7 @@ Public Class JoinedForwardScreensTests
                                                          WhenShown(Of FormFWDTrnListing)(Sub(dialog)
                                                                                              Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
                                                                                              ' the currency forwards alone
-                                                                                             Assert.All(ListedIn(grid, "qStockCode"), Sub(c) Assert.StartsWith("FWD*", c))
+                                                                                             Assert.All(ListedIn(grid, "qStockCode"), Sub(c) Assert.StartsWith("DCF*", c))
                                                                                              Focus(grid, ListedIn(grid, "qMasterID").IndexOf("FWDMSTJ2"))
                                                                                              Press(dialog, "BtnOK")
                                                                                          End Sub)

@@ -749,7 +749,7 @@ Public Class ScreensOfPiece8Tests
         Dim lines As String() = IO.File.ReadAllLines(file)
         Assert.Equal("FundCode,StockCode,Units", lines(0))
         ' Held on 31 March 2026: the forward traded in January and maturing in 2027.
-        Assert.Contains("FUND01,FWD*USD*MYR*CUST01,-50000", lines)
+        Assert.Contains("FUND01,DCF*USD*MYR*CUST01,-50000", lines)
     End Sub
 
     ' ---- Agency: agent payment ----

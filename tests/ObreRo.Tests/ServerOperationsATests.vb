@@ -95,11 +95,11 @@ Public Class ServerOperationsATests
     Public Sub EditedForwardDealIsListedAgainWithTheChange()
         SignIn()
         Dim master As String = UniqueCode("FWM"), group As String = UniqueCode("FWG")
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", master, "ParcelID", master & "P", "qFundCode", "FUND01", "qStockCode", "FWD*USD*MYR*CUST01", "qProductType", "FWD", "qTrnCode", "WC",
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", master, "ParcelID", master & "P", "qFundCode", "FUND01", "qStockCode", "DCF*USD*MYR*CUST01", "qProductType", "FWD", "qTrnCode", "WC",
                                "qCPCode", "CUST01", "qEventTrxID", group, "TradeDate", New Date(2026, 2, 2), "AccDate", New Date(2026, 2, 2), "PurchaseDate", New Date(2026, 1, 5), "PayDate", New Date(2026, 2, 4),
                                "MaturityDate", New Date(2027, 4, 15), "NCD", New Date(2027, 4, 13), "UnitFaceValue", -30000D, "TranPrice", 4.3D, "fRefPrice", 4.3D, "fTranRefPrice", 4.3D, "WSPrice", 4.3D,
                                "WSProfit", 0D, "WSSettledValue", 129000D, "SCNetProceed", 129000D, "SettCurrency", "MYR", "ContractNote", "CN" & master, "ValCode", "VAL01", "MasterBuyID", "FWDMSTJ1",
-                               "vaHedgeTagKey", "HTKJ1", "qEvtDeclareID", "", "CrossTrade", "0", "Remarks", "Forward close")
+                               "vaHedgeTagKey", "HTKJ1", "qEvtDeclareID", "HTKJ1", "CrossTrade", "0", "Remarks", "Forward close")
         Dim myUc As New UcRPCurrencyForwardBO()
         Dim listedRemarks As String = Nothing
         OpenTab(myUc, "Currency Forward Deal Entry",
