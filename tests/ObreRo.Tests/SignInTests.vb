@@ -63,5 +63,7 @@ Public Class SignInTests
         Assert.Contains(Class_EN_US.Str_PasswordSuccessfullyChanged, Messages)
 
         Assert.Equal(1, SignIn("newuser", "Changed@2027").Result)
+        ' the stand-in takes the last user signed in as the client's: the sample user again for the tests that follow
+        SignIn("admin", "Admin@2026")
     End Sub
 End Class
