@@ -6,7 +6,7 @@ Namespace RS_RadarCash
             Inherits FendarenDataTable(Of _FoCshBankDetailRow)
 
             Public Sub New()
-                MyBase.New("_FoCshBankDetail", "Description", GetType(String))
+                MyBase.New("_FoCshBankDetail", "Description", GetType(String), "qCurrencyCode", GetType(String), "qFundCode", GetType(String))
             End Sub
 
             Public Function New_FoCshBankDetailRow() As _FoCshBankDetailRow
