@@ -176,7 +176,8 @@ Public Class ServerOperationsCTests
                                  Find(Of ComboBoxEdit)(uc, "CmbTradingMode").SelectedIndex = 2
                                  Press(uc, "BtnStrategy")
                              End Sub)
-        Dim fund01 As String() = sampleOrders().Select(Function(r) Convert.ToString(r("qStockCode")) & "/" & CDec(r("OrderQty")) & "/" & CDec(r("OrderMV"))).OrderBy(Function(o) o).ToArray()
+        ' (the sample holdings; other tests may give FUND01 holdings of their own)
+        Dim fund01 As String() = sampleOrders().Where(Function(r) {"1155", "3182", "6888"}.Contains(Convert.ToString(r("qStockCode")))).Select(Function(r) Convert.ToString(r("qStockCode")) & "/" & CDec(r("OrderQty")) & "/" & CDec(r("OrderMV"))).OrderBy(Function(o) o).ToArray()
         ' the sample fund's orders would be listed by the pool order screens of later tests
         For Each order As DataRow In sampleOrders()
             order.Table.Rows.Remove(order)
