@@ -16,6 +16,10 @@ Public Module UiDriver
     ''' <summary>What a WhenShown step threw.</summary>
     Private m_ShownFailure As Exception
 
+    ''' <summary>The windows RunModal shows now (one inside another's step), and the WhenShown watches not done.</summary>
+    Private m_ModalDepth As Integer
+    Private ReadOnly m_Watches As New List(Of Timer)
+
 
 
     ''' <summary>The message boxes answered (two timers may see one box before it closes).</summary>
@@ -174,6 +178,7 @@ Public Module UiDriver
     ''' ShowDialog; of those, the first that isIt accepts when given), then closes it if the step left it open.</summary>
     Public Sub WhenShown(Of T As Form)(ByVal stepOnForm As Action(Of T), Optional ByVal isIt As Func(Of T, Boolean) = Nothing)
         Dim watch As New Timer With {.Interval = 100}
+        m_Watches.Add(watch)
         AddHandler watch.Tick, Sub()
                                    Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (isIt Is Nothing OrElse isIt(f)))
                                    If shown Is Nothing Then Return
@@ -217,8 +222,19 @@ Public Module UiDriver
                                                                End Sub))
                                End Sub
         answer.Start()
-        form.ShowDialog()
+        m_ModalDepth += 1
+        Try
+            form.ShowDialog()
+        Finally
+            m_ModalDepth -= 1
+        End Try
         answer.Stop()
+        If m_ModalDepth = 0 Then
+            ' What the test's step queued and no box or window took stays with this test, not the next.
+            Answers.Clear()
+            m_Watches.ForEach(Sub(w) w.Stop())
+            m_Watches.Clear()
+        End If
         If failure Is Nothing Then failure = m_ShownFailure
         m_ShownFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception("The step failed: " & failure.Message, failure)
