@@ -39,6 +39,11 @@ Public Module PortfolioStore
         Return Not (row.Table.Columns.Contains("SettFlag") AndAlso Text(row("SettFlag")) = "1")
     End Function
 
+    ''' <summary>True when the stored row is marked reversed (ReversalFlag 1).</summary>
+    Public Function Reversed(ByVal row As DataRow) As Boolean
+        Return row.Table.Columns.Contains("ReversalFlag") AndAlso Text(row("ReversalFlag")) = "1"
+    End Function
+
     ''' <summary>The sum of the column over the store's rows of the table named that match the (column, value) pairs.</summary>
     Public Function SumOf(ByVal tableName As String, ByVal column As String, ByVal ParamArray columnValues() As Object) As Decimal
         Dim rows As DataTable = Listing(tableName, columnValues)

@@ -291,7 +291,7 @@ Namespace Services
             ' The settlements (not reversed) of the fund's transactions traded on the trade date (every fund's, where none
             ' is named): the edit and reversal wizard lists them under their transactions (by SettleID) to reverse.
             Dim settled As New HashSet(Of String)(Table("BoAAAPositionTrn").Select().Where(Function(r) Matches(r, {"qFundCode", KeyOrAll(Step3Fund)}) AndAlso InRange(r, "TradeDate", TradeDate, TradeDate)).Select(Function(r) If(Text(r("qSettleID")), "")), StringComparer.OrdinalIgnoreCase)
-            Return RowsWhere(New DsProGenBo.BoAAASettlementTrnDataTable, Function(r) If(Text(r("qSettleID")), "") <> "" AndAlso settled.Contains(Text(r("qSettleID"))) AndAlso Not (r.Table.Columns.Contains("ReversalFlag") AndAlso Text(r("ReversalFlag")) = "1"))
+            Return RowsWhere(New DsProGenBo.BoAAASettlementTrnDataTable, Function(r) If(Text(r("qSettleID")), "") <> "" AndAlso settled.Contains(Text(r("qSettleID"))) AndAlso Not Reversed(r))
         End Function
 
         ''' <summary>The yield (a fraction) of a short-term bond priced as a discount instrument, the inverse of
@@ -314,7 +314,7 @@ Namespace Services
             Dim result As New DsProGenBo.pvBoAAAPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable
             Dim trades As DataTable = Table("BoAAAPositionTrn")
             For Each trade As DataRow In trades.Select().Where(Function(r) Matches(r, {"qProductType", KeyOrAll(Product), "qFundCode", KeyOrAll(Step3Fund), "qStockCode", KeyOrAll(Step3Stock), "qTrnCode", KeyOrAll(TrnMode)}) AndAlso
-                                                                   InRange(r, "TradeDate", TradeDate, TradeDate) AndAlso Not (trades.Columns.Contains("ReversalFlag") AndAlso Text(r("ReversalFlag")) = "1"))
+                                                                   InRange(r, "TradeDate", TradeDate, TradeDate) AndAlso Not Reversed(r))
                 Dim row As DataRow = result.NewRow()
                 For Each column As DataColumn In result.Columns
                     Dim source As String = If(column.ColumnName = "SettleID", "qSettleID", column.ColumnName)

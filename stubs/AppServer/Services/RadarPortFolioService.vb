@@ -739,11 +739,6 @@ Namespace Services
             Return changed
         End Function
 
-        ''' <summary>True when the stored row is marked reversed (ReversalFlag 1).</summary>
-        Private Shared Function Reversed(ByVal row As DataRow) As Boolean
-            Return row.Table.Columns.Contains("ReversalFlag") AndAlso Text(row("ReversalFlag")) = "1"
-        End Function
-
         Public Sub TemporaryqAgentCodeImport() Implements IRadarPortFolioService.TemporaryqAgentCodeImport
             ' A plain stand-in: the server imports the agent codes from the outside distribution system,
             ' which is not here.

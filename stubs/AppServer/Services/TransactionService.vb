@@ -90,10 +90,8 @@ Namespace Services
                     For Each last As DataRow In HoldingsOn(holdDate, "qStockCode", stock)
                         Dim units As Decimal = CDec(Num(last("UnitFaceValue")))
                         If units <= 0 Then Continue For
-                        Dim taxable As Decimal = Math.Round(units * rate("DivRate") / 100, 2)
-                        Dim exempt As Decimal = Math.Round(units * rate("TEDivRate") / 100, 2)
-                        Dim tax As Decimal = Math.Round(taxable * rate("TaxRate"), 2)
-                        Dim others As Decimal = Math.Round((taxable + exempt) * rate("OthDivFeeRate"), 2)
+                        Dim parts As Decimal() = Dividend(units, rate("DivRate"), rate("TEDivRate"), rate("TaxRate"), rate("OthDivFeeRate"))
+                        Dim taxable As Decimal = parts(0), exempt As Decimal = parts(1), tax As Decimal = parts(2), others As Decimal = parts(3)
                         Dim entitled As Decimal = If(rate("Ratio") > 0, Math.Floor(units * rate("Ratio")), units)
                         Dim trxID As String = NextNo("CEV")
                         Dim common As Object() = {"qEventTrxID", trxID, "qFundCode", last("qFundCode"), "qStockCode", stock, "qProductType", "EQT", "qTrnCode", decl("qTrnCode"), "TradeDate", evtExDate, "AccDate", evtExDate,
@@ -148,10 +146,8 @@ Namespace Services
                 If units <= 0 Then Continue For
                 Dim costSC As Decimal = CDec(Num(held("CostSC")))
                 Dim costFC As Decimal = If(Num(held("ExchgRate")) > 0, Math.Round(costSC / CDec(Num(held("ExchgRate"))), 2), costSC)
-                Dim taxable As Decimal = Math.Round(units * CDec(DivRate) / 100, 2)
-                Dim exempt As Decimal = Math.Round(units * CDec(TEDivRate) / 100, 2)
-                Dim tax As Decimal = Math.Round(taxable * CDec(TaxRate), 2)
-                Dim others As Decimal = Math.Round((taxable + exempt) * CDec(OthFeeRate), 2)
+                Dim parts As Decimal() = Dividend(units, CDec(DivRate), CDec(TEDivRate), CDec(TaxRate), CDec(OthFeeRate))
+                Dim taxable As Decimal = parts(0), exempt As Decimal = parts(1), tax As Decimal = parts(2), others As Decimal = parts(3)
                 Dim net As Decimal = taxable + exempt - tax - others
                 Dim reinvest As Boolean = OrgCode = "SD" AndAlso d_ReinvestPrice > 0
                 Dim added As Decimal = Calendar.Round(If(reinvest, net / CDec(d_ReinvestPrice), Math.Round(units * Ratio, 12)) / unit, 0, CInt(Choose(RoundingOpt + 1, 0, 2, 1))) * unit
@@ -161,6 +157,17 @@ Namespace Services
             Next
             result.AcceptChanges()
             Return result
+        End Function
+
+        ''' <summary>
+        ''' A holding's dividend, as GenerateCorpEvt books it and GetAfterCorpEvtList shows it: the taxable and tax exempt
+        ''' parts (the units times DivRate and TEDivRate, in cents a unit), the tax at the tax rate on the taxable part and
+        ''' the other charges at their rate on the gross.
+        ''' </summary>
+        Private Shared Function Dividend(ByVal units As Decimal, ByVal divRate As Decimal, ByVal teDivRate As Decimal, ByVal taxRate As Decimal, ByVal othRate As Decimal) As Decimal()
+            Dim taxable As Decimal = Math.Round(units * divRate / 100, 2)
+            Dim exempt As Decimal = Math.Round(units * teDivRate / 100, 2)
+            Return {taxable, exempt, Math.Round(taxable * taxRate, 2), Math.Round((taxable + exempt) * othRate, 2)}
         End Function
 
         Public Sub GetAMLTransactionMonitoring(ByVal vDate As Date, ByVal vTotalNoOfRecord As Integer) Implements ITransactionService.GetAMLTransactionMonitoring
