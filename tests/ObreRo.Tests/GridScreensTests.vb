@@ -94,7 +94,7 @@ Public Class GridScreensTests
 
     ' PORTFOLIO > Income Adjustment: the income transactions of a trade date and product type not yet
     ' reversed are listed; the focused one's figures fill the editors, local amounts shown also in the
-    ' foreign currency at its exchange rate, and clicking another row fills them with that one's.
+    ' foreign currency at its exchange rate, and clicking another row fills them with that one's, balanced.
     <Fact>
     Public Sub IncomeAdjustmentShowsTheFiguresOfTheClickedTransaction()
         SignIn()
@@ -124,17 +124,19 @@ Public Class GridScreensTests
         Assert.Equal("Interest income of Tenaga", clicked("txtRemarks"))
         Assert.Equal("4", clicked("txtExchangeRate"))
         Assert.Equal("1200", clicked("txtSCGrossProceed"))
-        Assert.Equal("1000", clicked("txtSCNetProceed"))
+        Assert.Equal("1080", clicked("txtSCNetProceed"))
         Assert.Equal("300", clicked("txtFCGrossProceed"))
-        Assert.Equal("250", clicked("txtFCNetProceed"))
+        Assert.Equal("270", clicked("txtFCNetProceed"))
         Assert.Equal("1200", clicked("txtSCTaxGrossProceed"))
         Assert.Equal("120", clicked("txtSCTaxAmount"))
         Assert.Equal("6", clicked("txtGrossDividend"))
         Assert.Equal("0.1", clicked("txtDividendTax"))
+        ' Its figures balance: nothing is left over to adjust.
+        Assert.Equal("0", clicked("txtDiff"))
     End Sub
 
     Private Shared Function Figures(ByVal root As Control) As Dictionary(Of String, String)
-        Return {"txtTranID", "txtRemarks", "txtExchangeRate", "txtSCGrossProceed", "txtSCNetProceed", "txtFCGrossProceed", "txtFCNetProceed", "txtSCTaxGrossProceed", "txtSCTaxAmount", "txtGrossDividend", "txtDividendTax"}.ToDictionary(Function(n) n, Function(n) Find(Of Control)(root, n).Text)
+        Return {"txtTranID", "txtRemarks", "txtExchangeRate", "txtSCGrossProceed", "txtSCNetProceed", "txtFCGrossProceed", "txtFCNetProceed", "txtSCTaxGrossProceed", "txtSCTaxAmount", "txtGrossDividend", "txtDividendTax", "txtDiff"}.ToDictionary(Function(n) n, Function(n) Find(Of Control)(root, n).Text)
     End Function
 
     ' ---- helpers ----

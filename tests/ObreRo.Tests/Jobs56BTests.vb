@@ -24,15 +24,19 @@ Public Class Jobs56BTests
         Assert.Equal("0.5", Find(Of TextEdit)(screen, "txtRatio").Text)
     End Sub
 
-    ' The declaration saved (remarks as given) and opened again by its ID keeps that ratio kind (the
-    ' radio index the screen sends, read back stored 1-based); not generated now.
+    ' The declaration saved (remarks as given), found by its ID typed into the look-up and opened again,
+    ' keeps that ratio kind (the radio index the screen sends, read back stored 1-based); not generated now.
     Private Shared Function SavedAndReopened(ByVal screen As Control, ByVal remark As String, ByVal table As String, ByVal idColumn As String) As Integer
         Find(Of MemoEdit)(screen, "MemoEditRemarks").Text = remark
         Answers.Enqueue(DialogResult.OK)
         Answers.Enqueue(DialogResult.No)
         Find(Of Button)(screen, "BtnCorpSave").PerformClick()
         Dim declareID = Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbEvtDeclareID")
-        declareID.SetMyValue(Convert.ToString(AppServer.Store.Table(table).Select().Single(Function(r) Convert.ToString(r("Remarks")) = remark)(idColumn)))
+        Dim id As String = Convert.ToString(AppServer.Store.Table(table).Select().Single(Function(r) Convert.ToString(r("Remarks")) = remark)(idColumn))
+        declareID.Controls.OfType(Of ComboBox)().First().Text = id
+        GetType(LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(declareID, Nothing)
+        Assert.Contains(id, CType(declareID.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("qEvtDeclareID"))))
+        declareID.SetMyValue(id)
         GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(declareID, {EventArgs.Empty})
         Return Find(Of RadioGroup)(screen, "RadioGroupRatio").SelectedIndex
     End Function

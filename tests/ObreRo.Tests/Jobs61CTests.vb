@@ -23,14 +23,14 @@ Public Class Jobs61CTests
 
     ' PORTFOLIO > Equity > Corporate Event Declaration Screen: the corporate event codes are offered with their
     ' descriptions; a bonus issue saved is found by its ID in the look-up and opens again; the sample dividend
-    ' EVD0001 opens, and its preview lists what each holding of the day before its ex-date gets.
+    ' EVD0001 opens, and its preview lists the holdings of the day before its ex-date and what each gets.
     <Fact>
     Public Sub CorporateEventDeclarationFindsTheSavedDeclarationAndOpensTheSampleDividend()
         SignIn()
         Dim uc As New UcRPCorpEvtDeclaration
         Dim remark As String = "J61C bonus " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim offered As String() = Nothing, savedDesc As String = Nothing, id As String = Nothing, found As String() = Nothing
-        Dim reopened As String() = Nothing, sample As String() = Nothing, preview As String() = Nothing
+        Dim reopened As String() = Nothing, sample As String() = Nothing, preview As String() = Nothing, held As String() = Nothing
         OpenTabCheckingLoad(uc, "Corporate Event Declaration Screen",
                             Sub()
                                 Find(Of CheckEdit)(uc, "ChkNewEvt").Checked = True
@@ -62,6 +62,7 @@ Public Class Jobs61CTests
                                 sample = {tranCode.Text, Find(Of TextEdit)(uc, "txtTranDesc").Text, Find(Of MemoEdit)(uc, "MemoEditRemarks").Text}
                                 uc.XtraTabCorpEvt.SelectedTabPage = uc.XtraTabPageCorpEvtPreview
                                 preview = Lines(CType(uc.GridControlCorp.DataSource, DataTable), "qFundCode", "PrevUFV", "TranUFV", "GrossProceed", "Tax", "NetProceed")
+                                held = Lines(CType(uc.GridControlCurrent.DataSource, DataTable), "qFundCode", "UnitFaceValue", "CostSC")
                             End Sub)
         Assert.Contains("SB Bonus issue", offered)
         Assert.Contains("SM Merger entitlement", offered)
@@ -72,11 +73,13 @@ Public Class Jobs61CTests
         Assert.Equal({"DV", "Dividend", "Interim dividend"}, sample)
         ' 0.25 cents a unit on the 20,000 units XR2F01 held on 4 December 2026.
         Assert.Contains("XR2F01 20000 0 50 0 50", preview)
+        Assert.Contains("FUND01 10000 93000", held)
+        Assert.Contains("XR2F01 20000 188000", held)
         ' No warning: only the save's own messages.
         Assert.Equal({MYLanguage.Str_Record & " " & id & " " & MYLanguage.Str_HasBeenSucSaved, MYLanguage.Str_WishToGenCorpEvt}, Messages.ToArray())
     End Sub
 
-    ' PORTFOLIO > Income Adjustment: the dividend J61CINC01 edited (its remarks) and saved is reversed and
+    ' PORTFOLIO > Income Adjustment: the dividend J61CINC01 saved unchanged is refused; edited (its remarks) and saved, it is reversed and
     ' replaced by a new transaction holding the figures the screen sends, which the list of its trade date then
     ' shows in its place; J61CINC02 split at 200 of its 500 gross becomes two transactions, the part entered and
     ' the rest.
@@ -90,6 +93,7 @@ Public Class Jobs61CTests
                                 Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcTranList")
                                 Find(Of DateEdit)(uc, "dtpTranDate").DateTime = New Date(2026, 3, 4)
                                 PickFromList(uc, "CmbProductType", "Equity", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                Press(uc, "btnSaveSett")
                                 Press(uc, "btnSaveSett")
                                 Find(Of TextEdit)(uc, "txtRemarks").Text = "Dividend of Maybank, adjusted"
                                 Answers.Enqueue(DialogResult.Yes)
@@ -109,6 +113,7 @@ Public Class Jobs61CTests
         Dim figures = Function(id As String) {"SCGrossProceed", "SCNetProceed", "TranIncome", "TranExpenses", "qStockCode", "Remarks"}.Select(Function(c) Convert.ToString(store.Select("qEventTrxID = '" & id & "'").Single()(c))).ToArray()
         Dim reversed = Function(id As String) Convert.ToString(store.Select("qEventTrxID = '" & id & "'").Single()("ReversalFlag"))
         Dim adjusted As String = adjustedList.Single(Function(id) id <> "J61CINC02")
+        Assert.Equal("Value Not Changed, kindly please amend the value before save. To change account date, please use reversal process.", Messages(0))
         Assert.Contains(MYLanguage.Str_TransactionAdjusted & adjusted, Messages)
         Assert.Equal({"500", "450", "500", "50", "1155", "Dividend of Maybank, adjusted"}, figures(adjusted))
         Assert.Equal("1", reversed("J61CINC01"))

@@ -6,7 +6,7 @@ Namespace RS_Transaction
             Inherits FendarenDataTable(Of pBoAAAPositionMstHstSelectCurCorpRow)
 
             Public Sub New()
-                MyBase.New("pBoAAAPositionMstHstSelectCurCorp", "qFundCode", GetType(String), "qStockCode", GetType(String), "UnitFaceValue", GetType(Decimal), "CostFC", GetType(String), "CostSC", GetType(String))
+                MyBase.New("pBoAAAPositionMstHstSelectCurCorp", "qFundCode", GetType(String), "qStockCode", GetType(String), "UnitFaceValue", GetType(Decimal), "CostFC", GetType(Decimal), "CostSC", GetType(Decimal))
             End Sub
 
             Public Function NewpBoAAAPositionMstHstSelectCurCorpRow() As pBoAAAPositionMstHstSelectCurCorpRow

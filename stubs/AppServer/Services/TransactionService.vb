@@ -228,16 +228,32 @@ Namespace Services
         End Function
 
         Public Function GetCurEqtCorpList(ByVal GetCurCorp As Boolean, ByVal ExDate_CurCorpGrid As Date, ByVal Stock As String, ByVal EntStockCode As String) As DsProGenBo.pBoAAAPositionMstHstSelectCurCorpDataTable Implements ITransactionService.GetCurEqtCorpList
-            Return ListRows(New DsProGenBo.pBoAAAPositionMstHstSelectCurCorpDataTable, "qStockCode", KeyOrAll(Stock))
+            ' The holdings of the stock on the date the screen works out (the last business day before the ex-date, or
+            ' the ex-date; 1/1/3000 for now), from the positions' history: units, cost, and cost in the fund's currency
+            ' at the position's rate, as GetAfterCorpEvtList shows them held.
+            Dim result As New DsProGenBo.pBoAAAPositionMstHstSelectCurCorpDataTable
+            For Each held As DataRow In HoldingsOn(ExDate_CurCorpGrid, "qStockCode", Stock)
+                If Num(held("UnitFaceValue")) <= 0 Then Continue For
+                Dim costSC As Decimal = CDec(Num(held("CostSC")))
+                result.Rows.Add(held("qFundCode"), held("qStockCode"), held("UnitFaceValue"), If(Num(held("ExchgRate")) > 0, Math.Round(costSC / CDec(Num(held("ExchgRate"))), 2), costSC), costSC)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetEvtDeclareIDLookUp(ByVal EvtDecID As String, ByVal Top As String) As DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable Implements ITransactionService.GetEvtDeclareIDLookUp
-            ' The declarations (BoEqtEvtDeclareTrn) whose ID starts with the text typed ("%%" all of them), or whose ex-date
-            ' it is, with their stock's name.
+            ' The declarations whose ID starts with the text typed ("%%" all of them), or whose ex-date it is, with their
+            ' stock's name: the equity ones (BoEqtEvtDeclareTrn) and the unit trust ones (aaUTFCorporateEvent). Both
+            ' declaration screens send this same request, so each is offered both kinds; each screen opens its own.
             Dim exDate As Date
-            Dim result As DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable = If(Date.TryParse(EvtDecID, exDate),
+            Dim byDate As Boolean = Date.TryParse(EvtDecID, exDate)
+            Dim result As DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable = If(byDate,
                 FilteredFrom("BoEqtEvtDeclareTrn", New DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable, "ExecuteDate", exDate.Date),
                 FilteredFrom("BoEqtEvtDeclareTrn", New DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable, "qEvtDeclareID", EvtDecID & "%"))
+            For Each utf As DataRow In If(byDate, Filtered(New FendarenServiceRef.RS_RadarUTF.DsProUTFFo.aaUTFCorporateEventDataTable, "ExecuteDate", exDate.Date),
+                                             Filtered(New FendarenServiceRef.RS_RadarUTF.DsProUTFFo.aaUTFCorporateEventDataTable, "qUTFDeclareID", EvtDecID & "%")).Rows
+                result.Rows.Add(utf("ExecuteDate"), DBNull.Value, utf("qUTFDeclareID"), utf("qStockCode"))
+            Next
             For Each row As DataRow In result.Rows
                 row("StockName") = Desc("StockName", "aaAAASecuritySdf", "qStockCode", row("qStockCode"))
             Next
