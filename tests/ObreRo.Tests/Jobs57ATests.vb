@@ -30,7 +30,7 @@ Public Class Jobs57ATests
     ' 32,000 units: 3.96125), an allocated sell stored without an
     ' order price (ORD11F0002) is valued at its allocated units and price, and the pending orders carry
     ' their stocks' asset class. The settled rows are the group's positions on the date, one a stock
-    ' with its sector: 6888 32,000 at 4.10 (131,200), 3182 2,000, 5347 39,500 and 1155 20,000.
+    ' with its sector: 6888 32,000 at 4.10 (131,200), 3182 2,000, 4707 20,000, 5347 39,500 and 1155 20,000.
     <Fact>
     Public Sub EquityFundViewCostsAPendingSellAtTheAverageCost()
         SignIn()
@@ -47,7 +47,7 @@ Public Class Jobs57ATests
         Assert.Equal({"EQT"}, rows.Select("TTrade = 1 AND qStockCode IN ('6888', '3182', '5225', '5819')").Select(Function(r) CStr(r("qAssetClass"))).Distinct().ToArray())
         Assert.DoesNotContain("", classes)
         Dim settled As String() = rows.Select("TTrade = 0", "qStockCode").Select(Function(r) String.Join("/", r("qStockCode"), CDec(r("UnitFaceValue")), r("SectorName"))).ToArray()
-        Assert.Equal({"1155/20000/Financial services", "3182/2000/Consumer products", "5347/39500/Utilities", "6888/32000/Telecommunications and media"}, settled)
+        Assert.Equal({"1155/20000/Financial services", "3182/2000/Consumer products", "4707/20000/Consumer products", "5347/39500/Utilities", "6888/32000/Telecommunications and media"}, settled)
         Dim held As DataRow = rows.Select("TTrade = 0 AND qStockCode = '6888'").Single()
         Assert.Equal(4.1D, CDec(held("Price")))
         Assert.Equal(131200.0, CDbl(held("MarketValueFC")))

@@ -526,12 +526,13 @@ Public Class ScreensOfPiece4Tests
         Assert.Single(AppServer.Store.Table("aaAAARateBenchmarkSdf").Select("qBenchmarkCode = 'LIB'").Where(Function(r) CDate(r("qDate")) = New Date(2026, 3, 2)))
     End Sub
 
+    ' The settled rows are each fund's positions in the stock on the date, with the units it lends.
     <Fact>
     Public Sub EquityStockViewSumsTheFundsHoldingsAndOpenOrdersOfAStock()
         SignIn()
-        ' FUND03 lends 5,000 of its 6888 (an SBL position of its own).
+        ' FUND01 lends 5,000 of its 1155 (an SBL position of its own).
         Dim lent As String = "SBL" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", lent, "qFundCode", "FUND03", "qStockCode", "6888", "qProductType", "SBL", "UnitFaceValue", -5000, "HistoryDate", New Date(2026, 12, 1))
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", lent, "qFundCode", "FUND01", "qStockCode", "1155", "qProductType", "SBL", "UnitFaceValue", -5000, "HistoryDate", New Date(2026, 12, 1))
         Dim screen As New UcRPStockView
         screen.Set_ProductType("EQT")
         Try
@@ -539,17 +540,25 @@ Public Class ScreensOfPiece4Tests
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("6888")
                                                      Assert.Equal("MYR - Axiata Group Berhad", Find(Of Control)(screen, "TxtStockName").Text)
                                                      Dim grid As GridView = View(screen, "GridFund")
-                                                     ' The fund's holding and the two sale orders (negative units at the order price).
-                                                     Assert.Equal(3, grid.RowCount)
-                                                     Assert.Equal("25,000.00", Find(Of LabelControl)(screen, "LblUnits").Text)
-                                                     Assert.Equal("107,500.00", Find(Of LabelControl)(screen, "LblMV").Text)
-                                                     Dim holding As Integer = FindRow(grid, "qFundCode", "FUND03")
-                                                     Assert.Equal(2.63, CDbl(grid.GetRowCellValue(holding, "MVP")))
-                                                     Assert.Equal(5.0, CDbl(grid.GetRowCellValue(holding, "UnGnLP")))
-                                                     Assert.Equal(-5000.0, CDbl(grid.GetRowCellValue(holding, "SBLUnit")))
-                                                     Dim sale As Integer = FindRow(grid, "qFundCode", "FUND01")
-                                                     Assert.Equal(-15000.0, CDbl(grid.GetRowCellValue(sale, "UnitFaceValue")))
+                                                     Dim settled = Function(fund As String) Enumerable.Range(0, grid.RowCount).Single(Function(i) CStr(grid.GetRowCellValue(i, "qFundCode")) = fund AndAlso CInt(grid.GetRowCellValue(i, "TTrade")) = 0)
+                                                     ' FUND01's and FUND02's holdings (20,000 and 12,000 at 4.10) and their two sale orders
+                                                     ' (negative units at the order price).
+                                                     Assert.Equal(4, grid.RowCount)
+                                                     Assert.Equal("7,000.00", Find(Of LabelControl)(screen, "LblUnits").Text)
+                                                     Assert.Equal("28,700.00", Find(Of LabelControl)(screen, "LblMV").Text)
+                                                     Dim holding As Integer = settled("FUND01")
+                                                     Assert.Equal(82000D, CDec(grid.GetRowCellValue(holding, "MarketValueFC")))
+                                                     Assert.Equal(3.8, CDbl(grid.GetRowCellValue(holding, "UnGnLP")))
+                                                     Dim sale As Integer = FindRow(grid, "UnitFaceValue", -15000.0)
                                                      Assert.Equal(-0.12, CDbl(grid.GetRowCellValue(sale, "MVP")))
+                                                     ' 1155: FUND01's two positions (10,000 each, 188,000 in all), 5,000 of them lent.
+                                                     Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("1155")
+                                                     grid = View(screen, "GridFund")
+                                                     holding = settled("FUND01")
+                                                     Assert.Equal(20000.0, CDbl(grid.GetRowCellValue(holding, "UnitFaceValue")))
+                                                     Assert.Equal(9.4D, CDec(grid.GetRowCellValue(holding, "AvgCost")))
+                                                     Assert.Equal(-5000.0, CDbl(grid.GetRowCellValue(holding, "SBLUnit")))
+                                                     Assert.True(screen.GvColSBLUnit.Visible)
                                                      ' 5347: FUND02's sale of 5,000 is costed at the fund's average cost of the day
                                                      ' before, its holdings' 440,450 over 39,500 units.
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("5347")

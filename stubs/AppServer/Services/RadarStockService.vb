@@ -661,8 +661,38 @@ Namespace Services
         End Function
 
         Public Function GetMstStockView(ByVal StockCode As String, ByVal GetBoBizDate As Date) As DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable Implements IRadarStockService.GetMstStockView
-            ' The view's own columns only: the screen adds its NAV, share and lending columns to it.
-            Return Filtered(New DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable, "qStockCode", KeyOrAll(StockCode))
+            ' Each fund's equity position in the stock on the date (each position's last row on or before it), as
+            ' GetMstFundView works out the fund view's: units, cost (in the fund's currency at each position's rate) and
+            ' average cost, the price of the latest valuation (the stock's last price where it holds none), and market
+            ' value at the rate of the stock's currency to the fund's (1 where none is stored). The screen adds its NAV,
+            ' share and lending (the fund's SBL units) columns and the open orders.
+            Dim result As New DsProEqtFo.BoAAAPositionMstHstSelectByStockViewDataTable
+            Dim field = Function(h As DataRow, c As String) If(h.Table.Columns.Contains(c), Num(h(c)), 0)
+            Dim stockCurrency As String = Desc("StockCurrency", "aaAAASecuritySdf", "qStockCode", StockCode)
+            For Each fund In HoldingsOn(GetBoBizDate, "qStockCode", If(StockCode, ""), "qProductType", "EQT").GroupBy(Function(h) Text(h("qFundCode"))).OrderBy(Function(g) g.Key)
+                Dim units As Double = fund.Sum(Function(h) Num(h("UnitFaceValue")))
+                If units = 0 Then Continue For
+                Dim price As Double = field(fund.OrderBy(Function(h) CDate(ToType(h("HistoryDate"), GetType(Date)))).Last(), "PriceCurr")
+                If price = 0 Then price = CDbl(GetSingleStockPriceSingleFund(StockCode, fund.Key))
+                Dim row As DsProEqtFo.BoAAAPositionMstHstSelectByStockViewRow = result.NewBoAAAPositionMstHstSelectByStockViewRow()
+                row.qFundCode = fund.Key
+                row.FundName = Desc("FundName", "aaAAAFundSdf", "qFundCode", fund.Key)
+                row.FundCurrency = Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", fund.Key)
+                Dim rate As Double = CDbl(ExchangeRate(stockCurrency, row.FundCurrency, GetBoBizDate))
+                row.UnitFaceValue = units
+                row.PriceCurr = price
+                row.CostSC = fund.Sum(Function(h) field(h, "CostSC"))
+                row.CostFC = CDec(Math.Round(fund.Sum(Function(h) field(h, "CostSC") / If(field(h, "ExchgRate") > 0, field(h, "ExchgRate"), 1)), 2))
+                row.AveragePriceSC = row.CostSC / units
+                row.AvgCost = CDec(Math.Round(row.CostFC / units, 4))
+                row.MarketValueSC = Math.Round(units * price, 2)
+                row.MarketValueFC = CDec(Math.Round(units * price * If(rate = 0, 1, rate), 2))
+                row.UnGnL = row.MarketValueFC - row.CostFC
+                row.TTrade = 0
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetNAVByFund(ByVal FundCode As String) As Decimal Implements IRadarStockService.GetNAVByFund
