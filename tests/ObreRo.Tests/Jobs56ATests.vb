@@ -35,16 +35,31 @@ Public Class Jobs56ATests
                End Sub
     End Function
 
+    ' The reversal listing lists the day's deals; the step records the holding's deals (code and float rate),
+    ' ticks its deal of the code given and reverses it.
+    Private Shared Function ReverseDeal(ByVal master As String, ByVal code As String, ByVal listed As List(Of String)) As Action(Of FormIRSTrnListing)
+        Return Sub(f)
+                   Press(f, "btnList")
+                   Dim deals As DataTable = CType(f.gcIRSTrn.DataSource, DataTable)
+                   Dim ours As List(Of DataRow) = deals.Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("MasterBuyID")) = master).ToList()
+                   listed.Clear()
+                   listed.AddRange(ours.Select(Function(r) Convert.ToString(r("qTrnCode")) & " " & CDec(r("FloatRate")).ToString("0.####")))
+                   f.gvIRSTrn.SetRowCellValue(deals.Rows.IndexOf(ours.First(Function(r) Convert.ToString(r("qTrnCode")) = code)), "Select", True)
+                   Press(f, "btnReverse")
+               End Sub
+    End Function
+
     ' PORTFOLIO > Forward Rate Agreement, Open: FUND01 pays 3.5% fixed on KLB for 7 months from month 3
     ' (a new code, FRA*MYR*B01*7M, created as it is saved); Fixing lists it from List Holding and fixes
     ' KLB at 4%, Close closes it (it leaves the holdings), and Edit > List Transaction lists the
-    ' holding's opening, fixing and close: the fixing opens with the rate fixed, and so does the close.
+    ' holding's opening, fixing and close: the fixing opens with the rate fixed, and so does the close;
+    ' the close reversed, the holding is listed again as it stood before it.
     <Fact>
     Public Sub FraOpenedOnANewCodeIsHeldFixedClosedAndListed()
         SignIn()
         Dim uc As New UCRPFRADealEntry
         Dim units As Decimal = New Random().Next(100, 900) * 1000
-        Dim atFixing As New List(Of DataRow), atClose As New List(Of DataRow), afterClose As New List(Of DataRow)
+        Dim atFixing As New List(Of DataRow), atClose As New List(Of DataRow), afterClose As New List(Of DataRow), afterReversal As New List(Of DataRow)
         Dim master As String = Nothing, codes As New List(Of String), fixingRate As Decimal, closeShown As String = Nothing
         OpenTab(uc, "FRA Deal Entry", Sub()
                                           uc.txtMonth.Text = "7"
@@ -77,28 +92,35 @@ Public Class Jobs56ATests
                                           WhenShown(PickDeal(master, "IC", New List(Of String)))
                                           Press(uc, "btnListTrn")
                                           closeShown = uc.LblInformation.Text
+                                          WhenShown(ReverseDeal(master, "IC", New List(Of String)))
+                                          Press(uc, "btnReverse")
+                                          uc.CmbTranMode.SelectedIndex = 2
+                                          WhenShown(PickHolding("FRA*MYR*B01*7M", -units, afterReversal))
+                                          Press(uc, "btnListHolding")
                                       End Sub)
-        Assert.True(Messages.Count = 3 AndAlso Messages.All(Function(m) m = MainMdl.MYLanguage.Str_RecordsSaved), String.Join(" | ", Messages))
+        Assert.Equal({MainMdl.MYLanguage.Str_RecordsSaved, MainMdl.MYLanguage.Str_RecordsSaved, MainMdl.MYLanguage.Str_RecordsSaved, String.Format(MainMdl.MYLanguage.Str_IRSReverseMsg, "FRA")}, Messages.ToArray())
         Assert.Equal(0.035D, CDec(atFixing(0)("FixedRate")))
         Assert.Equal(0.04D, CDec(atClose(0)("PurchaseYTM")))
         Assert.Empty(afterClose)
         Assert.Equal(New String() {"IO", "II", "IC"}, codes.ToArray())
         Assert.Equal(0.04D, fixingRate)
         Assert.Equal(MainMdl.MYLanguage.Str_FRAEditAgreement & "(" & MainMdl.MYLanguage.Str_FRAClose & ")", closeShown)
+        Assert.Equal({master, "0.04"}, {Convert.ToString(Assert.Single(afterReversal)("qMasterID")), CDec(afterReversal(0)("PurchaseYTM")).ToString("0.####")})
     End Sub
 
     ' PORTFOLIO > Interest Rate Swap Deal Entry, Open: FUND01 pays 3.6% fixed against KLB (3.8% for the
     ' first 6 months) on IRS*MYR*B01*6M, a new code; Fixing lists it from List Holding and fixes KLB at 4%
     ' for the next period; Edit/Reverse lists its opening and fixing, the fixing opens with KLB at 4% and
-    ' the last period's 3.8%, Reverse with nothing ticked reverses nothing, and the opening reversed takes
-    ' the holding off the holding list.
+    ' the last period's 3.8% and is saved again at 4.2% (it replaces the fixing, on its holding), Reverse
+    ' with nothing ticked reverses nothing, the fixing reversed leaves the holding on its first period at
+    ' 3.8%, and the opening reversed takes the holding off the holding list.
     <Fact>
     Public Sub IrsOpenedIsHeldFixedAndItsOpeningReversedWithTheHolding()
         SignIn()
         Dim uc As New UCRPIRSDealEntry
         Dim units As Decimal = New Random().Next(100, 900) * 1000
-        Dim atFixing As New List(Of DataRow), afterReversal As New List(Of DataRow)
-        Dim master As String = Nothing, codes As New List(Of String), rates As Decimal() = Nothing
+        Dim atFixing As New List(Of DataRow), afterEdit As New List(Of DataRow), afterFixingReversed As New List(Of DataRow), afterReversal As New List(Of DataRow)
+        Dim master As String = Nothing, codes As New List(Of String), rates As Decimal() = Nothing, edited As New List(Of String)
         OpenTab(uc, "IRS Deal Entry", Sub()
                                           uc.cmbSettCurr.EditValue = "MYR"
                                           uc.cmbFloatIndex.EditValue = "KLB"
@@ -120,16 +142,24 @@ Public Class Jobs56ATests
                                           WhenShown(PickDeal(master, "II", codes))
                                           Press(uc, "btnListTrn")
                                           rates = {uc.calcFloatRate.Value, uc.calcLCDFloatRate.Value}
+                                          uc.calcFloatRate.Value = 0.042D
+                                          Press(uc, "btnSave")
+                                          uc.cmbTranType.SelectedIndex = 1
+                                          WhenShown(PickHolding("IRS*MYR*B01*6M", -units, afterEdit))
+                                          Press(uc, "btnListHolding")
+                                          uc.cmbTranType.SelectedIndex = 3
                                           WhenShown(Of FormIRSTrnListing)(Sub(f)
                                                                               Press(f, "btnList")
                                                                               Press(f, "btnReverse")
                                                                               ' a reversal of nothing leaves the list to be listed again
-                                                                              Press(f, "btnList")
-                                                                              Dim deals As DataTable = CType(f.gcIRSTrn.DataSource, DataTable)
-                                                                              Dim ours As List(Of DataRow) = deals.Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("MasterBuyID")) = master).ToList()
-                                                                              f.gvIRSTrn.SetRowCellValue(deals.Rows.IndexOf(ours.First(Function(r) Convert.ToString(r("qTrnCode")) = "IO")), "Select", True)
-                                                                              Press(f, "btnReverse")
+                                                                              ReverseDeal(master, "II", edited)(f)
                                                                           End Sub)
+                                          Press(uc, "btnReverse")
+                                          uc.cmbTranType.SelectedIndex = 1
+                                          WhenShown(PickHolding("IRS*MYR*B01*6M", -units, afterFixingReversed))
+                                          Press(uc, "btnListHolding")
+                                          uc.cmbTranType.SelectedIndex = 3
+                                          WhenShown(ReverseDeal(master, "IO", New List(Of String)))
                                           Press(uc, "btnReverse")
                                           uc.cmbTranType.SelectedIndex = 1
                                           WhenShown(PickHolding("IRS*MYR*B01*6M", -units, afterReversal))
@@ -138,7 +168,10 @@ Public Class Jobs56ATests
         Assert.Equal(0.038D, CDec(atFixing(0)("PurchaseYTM")))
         Assert.Equal(New String() {"IO", "II"}, codes.ToArray())
         Assert.Equal({0.04D, 0.038D}, rates)
-        Assert.Single(Messages.Where(Function(m) m = String.Format(MainMdl.MYLanguage.Str_IRSReverseMsg, "IRS")))
+        Assert.Equal({master, "0.042"}, {Convert.ToString(Assert.Single(afterEdit)("qMasterID")), CDec(afterEdit(0)("PurchaseYTM")).ToString("0.####")})
+        Assert.Equal(New String() {"IO 0.038", "II 0.042"}, edited.ToArray())
+        Assert.Equal({"0.038", Convert.ToString(atFixing(0)("LCD"))}, {CDec(Assert.Single(afterFixingReversed)("PurchaseYTM")).ToString("0.####"), Convert.ToString(afterFixingReversed(0)("LCD"))})
+        Assert.Equal(2, Messages.Where(Function(m) m = String.Format(MainMdl.MYLanguage.Str_IRSReverseMsg, "IRS")).Count())
         Assert.Empty(afterReversal)
     End Sub
 

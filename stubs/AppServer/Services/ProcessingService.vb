@@ -483,10 +483,10 @@ Namespace Services
             ' deals under one deal ID (the one edited when TrnID names it), as the holding list, Fixing, Close, List
             ' Transaction and Reverse read them.
             ' A fixing (II) or close (IC) of swap holdings: each fund row is listed among the swap deals as an event of its
-            ' own, with the deal's terms as an opening's (the rate fixed as FloatRate, the last period's as TranYTM); a fixing
-            ' moves the holding on to the coupon period sent (the screen sends the next period as LCD and NCD) at the float
-            ' rate fixed, a close takes the units closed off the holding, which leaves once none are left. Other deals' rows
-            ' (a currency swap's) are kept as sent.
+            ' own (the one edited when TrnID names it), with the deal's terms as an opening's (the rate fixed as FloatRate,
+            ' the last period's as TranYTM); the holding then stands as its deals leave it (IRSHoldingFromDeals): a fixing
+            ' moves it on to the coupon period sent (the screen sends the next period as LCD and NCD) at the float rate
+            ' fixed, a close takes the units closed off it. Other deals' rows (a currency swap's) are kept as sent.
             Const holdings As String = "pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"
             If TrnCode = "IO" Then
                 Dim sent As Func(Of DataRow, String, Object) = Function(r, c) If(DTIRS.Columns.Contains(c), r(c), Nothing)
@@ -500,7 +500,7 @@ Namespace Services
                            "PurchaseYTM", FloatRate, "ValueYTM", FloatRate, "FloatIndex", FloatIndex, "DayCountBasis", ExcelBasis, "Frequency", Frequency, "PurchaseDate", PurchaseDate,
                            "LCD", LCD, "NCD", NCD, "MaturityDate", MaturityDate, "ValCode", ValCode, "MarketValue", 0, "Adjustment", 0, "SCNetProceed", 0, "WSProfit", sent(row, "WSProfit"),
                            "ExchgRateSF", sent(row, "ExchgRateSF"))
-                    Upsert("pvBoAAAPositionTrnGetTrnMstExt", 2, "qEventTrxID", dealID, "MasterBuyID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
+                    Upsert("pvBoAAAPositionTrnGetTrnMstExt", 2, "qEventTrxID", dealID, "MasterBuyID", masterID, "ParcelID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
                            "qCPCode", CPCode, "TradeDate", DealDate, "ValueDate", ValueDate, "AccDate", AccDate, "PayDate", PayDate, "PurchaseDate", PurchaseDate, "MaturityDate", MaturityDate, "LCD", LCD, "NCD", NCD,
                            "FixedRate", FixedRate, "FloatRate", FloatRate, "TranYTM", LCDFloatRate, "TranPrice", sent(row, "TranPrice"), "UnitFaceValue", row("UnitFaceValue"), "CummFV", row("UnitFaceValue"),
                            "SCNetProceed", 0, "ExchgRateSF", sent(row, "ExchgRateSF"), "SettCurrency", SettCurr, "FloatIndex", FloatIndex, "DayCountBasis", ExcelBasis, "Frequency", Frequency, "ValCode", ValCode,
@@ -515,17 +515,38 @@ Namespace Services
             For Each row As DataRow In DTIRS.Rows
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim masterID As String = Text(row("qMasterID"))
-                Insert("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", NextNo("IRST"), "MasterBuyID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
+                Upsert("pvBoAAAPositionTrnGetTrnMstExt", 2, "qEventTrxID", If(String.IsNullOrEmpty(TrnID), NextNo("IRST"), TrnID), "MasterBuyID", masterID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "DerType", GetIRSDerType,
                        "qCPCode", CPCode, "TradeDate", DealDate, "ValueDate", ValueDate, "AccDate", AccDate, "PayDate", PayDate, "PurchaseDate", PurchaseDate, "MaturityDate", MaturityDate, "LCD", LCD, "NCD", NCD,
                        "FixedRate", FixedRate, "FloatRate", FloatRate, "TranYTM", LCDFloatRate, "TranPrice", row("TranPrice"), "UnitFaceValue", row("UnitFaceValue"), "CummFV", row("CummFV"), "SCNetProceed", row("SCNetProceed"),
                        "SettCurrency", SettCurr, "FloatIndex", FloatIndex, "DayCountBasis", ExcelBasis, "Frequency", Frequency, "ValCode", ValCode, "ReversalFlag", 0, "Remarks", Remarks)
-                If TrnCode = "II" Then
-                    Upsert(holdings, 1, "qMasterID", masterID, "LCD", LCD, "NCD", NCD, "PurchaseYTM", FloatRate, "ValueYTM", FloatRate)
-                Else
-                    Dim unitsLeft As Double = Num(Find("UnitFaceValue", holdings, "qMasterID", masterID)) + Num(row("UnitFaceValue"))
-                    If unitsLeft = 0 Then Delete(holdings, "qMasterID", masterID) Else Upsert(holdings, 1, "qMasterID", masterID, "UnitFaceValue", unitsLeft)
-                End If
+                IRSHoldingFromDeals(masterID)
             Next
+        End Sub
+
+        ''' <summary>
+        ''' The swap or FRA holding as its deals not reversed leave it: the units of its opening (IO) and of its closes
+        ''' (IC), on the period and float rate of its last opening or fixing (II), its other terms the opening's where it
+        ''' had left; none once no opening stands or no units are left.
+        ''' </summary>
+        Friend Shared Sub IRSHoldingFromDeals(ByVal masterID As String)
+            Const holdings As String = "pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock"
+            If String.IsNullOrEmpty(masterID) Then Return
+            Dim deals As DataRow() = PlainRows("pvBoAAAPositionTrnGetTrnMstExt", "MasterBuyID", masterID).Select().Where(Function(r) Not Reversed(r)).ToArray()
+            Dim coded = Function(codes As String) deals.Where(Function(r) codes.Split(","c).Any(Function(c) Same(r("qTrnCode"), c)))
+            Dim opening As DataRow = coded("IO").FirstOrDefault()
+            Dim units As Double = If(opening Is Nothing, 0, coded("IO,IC").Sum(Function(r) Num(r("UnitFaceValue"))))
+            If units = 0 Then
+                Delete(holdings, "qMasterID", masterID)
+                Return
+            End If
+            Dim period As DataRow = coded("IO,II").OrderBy(Function(r) CDate(ToType(r("LCD"), GetType(Date)))).Last()
+            If Store.Find("qMasterID", holdings, "qMasterID", masterID) Is Nothing Then
+                Insert(holdings, "qMasterID", masterID, "ParcelID", If(Text(opening("ParcelID")), masterID), "qFundCode", opening("qFundCode"), "qStockCode", opening("qStockCode"), "DerType", opening("DerType"), "StockCurrency", opening("SettCurrency"),
+                       "CummFV", opening("UnitFaceValue"), "FixedRate", opening("TranPrice"), "WSPrice", opening("FixedRate"), "TranPrice", opening("TranPrice"), "FloatIndex", opening("FloatIndex"), "DayCountBasis", opening("DayCountBasis"),
+                       "Frequency", opening("Frequency"), "PurchaseDate", opening("PurchaseDate"), "MaturityDate", opening("MaturityDate"), "ValCode", opening("ValCode"), "MarketValue", 0, "Adjustment", 0, "SCNetProceed", 0,
+                       "WSProfit", 0, "ExchgRateSF", opening("ExchgRateSF"))
+            End If
+            Upsert(holdings, 1, "qMasterID", masterID, "UnitFaceValue", units, "LCD", period("LCD"), "NCD", period("NCD"), "PurchaseYTM", period("FloatRate"), "ValueYTM", period("FloatRate"))
         End Sub
 
         Public Sub SblRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundCode As String, ByVal StockCode As String) Implements IProcessingService.SblRevaluation

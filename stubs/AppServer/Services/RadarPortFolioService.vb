@@ -549,11 +549,15 @@ Namespace Services
 
         Public Sub IRSDTwithLimit(ByRef dt As DataTable, ByVal StockCode As String, ByVal Currency As String, ByVal arg3 As String, ByVal DateDiff As Integer, ByVal BizDate As Date, ByVal arg6 As Boolean) Implements IRadarPortFolioService.IRSDTwithLimit
             ' The table gets each of the allocation grid's columns it lacks (a new grid's table has none, a deal
-            ' listed for Edit lacks the grid's own, such as Veto); then each fund row gets its NAV (latest) and
-            ' the room its limits leave for the stock (no rule: no limit).
+            ' listed for Edit lacks the grid's own, such as Veto, and names its holding as MasterBuyID, which the
+            ' grid reads as qMasterID); then each fund row gets its NAV (latest) and the room its limits leave for
+            ' the stock (no rule: no limit).
             If dt Is Nothing Then dt = New DataTable("IRSTrn")
             For Each name As String In {"qFundCode", "qStockCode", "qTrnCode", "qMasterID", "ParcelID", "Remarks", "ValCode", "FloatIndex", "SecFloatIndex", "Veto", "VetoErr"}
                 If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(String)).DefaultValue = ""
+            Next
+            For Each row As DataRow In dt.Select("qMasterID IS NULL OR qMasterID = ''")
+                If dt.Columns.Contains("MasterBuyID") Then row("qMasterID") = row("MasterBuyID")
             Next
             For Each name As String In {"UnitFaceValue", "CummFV", "TranPrice", "FixedRate", "FloatRate", "WSProfit", "WSPrice", "MarketValue", "ExchgRateSF", "FXExchgRate", "SCGrossProceed", "SCNetProceed", "SecondPrincipal", "SwapNetProceed", "VAT", "NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Frequency", "DayCountBasis"}
                 If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(Double)).DefaultValue = 0
@@ -612,14 +616,15 @@ Namespace Services
 
         Public Function ReverseIRSEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date, ByVal CheckState As String) As Boolean Implements IRadarPortFolioService.ReverseIRSEvent
             ' Each deal ticked is marked reversed on the accounting date, so it leaves the listing; with "reverse
-            ' all related" ticked (CheckState 1), so are the other deals of its holding (MasterBuyID). A reversed
-            ' opening (IO, or one among all related) takes its holding off the holding list with it. True when a deal was
-            ' reversed (none is when none was ticked).
+            ' all related" ticked (CheckState 1), so are the other deals of its holding (MasterBuyID). The holding then
+            ' stands as its deals left standing leave it: a reversed opening takes it off the holding list, a reversed
+            ' fixing or close leaves it as it stood before that deal. True when a deal was reversed (none is when none
+            ' was ticked).
             Dim reversed As Integer = 0
             For Each row As DataRow In ToTable.Rows
                 reversed += SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "qEventTrxID", Text(row("qEventTrxID")), "ReversalFlag", 1, "RevDate", RevAccDate)
                 If CheckState = "1" Then SetOn({"pvBoAAAPositionTrnGetTrnMstExt"}, "MasterBuyID", Text(row("MasterBuyID")), "ReversalFlag", 1, "RevDate", RevAccDate)
-                If (Same(row("qTrnCode"), "IO") OrElse CheckState = "1") AndAlso Text(row("MasterBuyID")) <> "" Then Delete("pvBoAAAPositionMstHstSelectCurrentIRSHoldingbyStock", "qMasterID", Text(row("MasterBuyID")))
+                ProcessingService.IRSHoldingFromDeals(Text(row("MasterBuyID")))
             Next
             Return reversed > 0
         End Function
