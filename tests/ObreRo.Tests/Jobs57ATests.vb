@@ -119,8 +119,8 @@ Public Class Jobs57ATests
     End Sub
 
     ' DERIVATIVE > Fund View: the group's currency forward and linked note orders are listed with their
-    ' securities' names and asset class, the note at its settlement amount and strike price; the stored
-    ' view rows that name no fund are not GRP01's.
+    ' securities' names and asset class, the note at its settlement amount and strike price, valued at
+    ' that cost (no loss); the stored view rows that name no fund are not GRP01's.
     <Fact>
     Public Sub DerivativeFundViewListsTheForwardAndLinkedNoteOrders()
         SignIn()
@@ -145,7 +145,7 @@ Public Class Jobs57ATests
         Assert.Equal("Dual currency note MYR BRK01", CStr(lnk("StockName")))
         Assert.Equal("DEV", CStr(lnk("qAssetClass")))
         Assert.Equal("DLN", CStr(lnk("qDerType")))
-        Assert.Equal(40270D, CDec(lnk("CostFC")))
+        Assert.Equal({40270D, 40270D, 0D}, {CDec(lnk("CostFC")), CDec(lnk("MarketValueFC")), CDec(lnk("UnGnL"))})
         Assert.Equal(4.3D, CDec(lnk("RefPrice")))
         Assert.Empty(rows.Select("qMasterID LIKE 'MID06%'"))
     End Sub

@@ -5,16 +5,48 @@ Namespace Services
 
     Partial Public Class RadarDerivativeService
 
+        ''' <summary>
+        ''' The stored holding rows of the view that are of the group's funds, and the group's linked notes
+        ''' (FoLnkPositionTrn, not cancelled) as pending rows (TTrade 1) valued from their deal as the view's
+        ''' other pending rows are, at cost: at their principal (else the principal ordered), settlement amount
+        ''' (else the principal) at their rate, maturity and strike price, with no gain or loss.
+        ''' </summary>
         Public Function GetDEVMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProDevFo.sp_GetDevMstFundViewDataTable Implements IRadarDerivativeService.GetDEVMstFundView
-            ' The stored holding rows of the view that are of the group's funds.
-            Return GroupRows(New DsProDevFo.sp_GetDevMstFundViewDataTable, FundGrpCode)
+            Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
+            Dim result As DsProDevFo.sp_GetDevMstFundViewDataTable = GroupRows(New DsProDevFo.sp_GetDevMstFundViewDataTable, FundGrpCode)
+            Dim notes As New DsProDevFo.FoDevMstFundViewDataTable
+            For Each order As DataRow In Table("FoLnkPositionTrn").Select().Where(Function(r) OfFunds(r, funds))
+                Dim principal As Double = If(Num(Stored(order, "PrincipalAmt")) <> 0, Num(Stored(order, "PrincipalAmt")), Num(Stored(order, "OrderPrincipalAmt")))
+                AddOrderRow(notes, "LNK", order, principal, If(Num(Stored(order, "SettleAmount")) <> 0, Num(Stored(order, "SettleAmount")), principal), Stored(order, "MaturityDate"), Num(Stored(order, "StrikePrice")))
+            Next
+            For Each note As DataRow In notes.Rows
+                Dim row As DataRow = result.NewRow()
+                For Each column As String In {"qProductType", "qStockCode", "qDerType", "StockName", "StockCurrency", "qAssetClass", "qKLSESector", "SectorName", "MaturityDate"}
+                    row(column) = note(column)
+                Next
+                Dim face As Double = Num(note("FaceValue")), settled As Double = Num(note("SettleAmount")), cost As Double = settled / Num(note("ExchgRateSF"))
+                row("PurchaseDate") = note("TradeDate")
+                row("UnitFaceValue") = face
+                row("RefPrice") = note("RefPriceRetail")
+                row("CostSC") = settled
+                row("CostFC") = cost
+                row("MarketValueFC") = cost
+                row("AvgCost") = If(face = 0, 0, cost / face)
+                row("AvgCostSC") = If(face = 0, 0, settled / face)
+                For Each column As String In {"AccruedInterest", "Price", "PurchaseYTM", "ValueYTM", "UnGnL", "FreezeUnit"}
+                    row(column) = 0
+                Next
+                row("TTrade") = 1
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         ''' <summary>
         ''' The derivative orders of the group's funds (not cancelled), which the fund view adds to the
         ''' holdings: the currency forward orders (FoCurOrderTrn of product FWD) at their face value, maturity
-        ''' and reference price, and the linked note orders (FoLnkPositionTrn, product LNK) at their principal
-        ''' (else the principal ordered), settlement amount (else the principal), maturity and strike price.
+        ''' and reference price. The linked notes are the view's own pending rows (GetDEVMstFundView).
         ''' </summary>
         Public Function GetFoDEVMstFundView(ByVal FundGrpCode As String) As DsProDevFo.FoDevMstFundViewDataTable Implements IRadarDerivativeService.GetFoDEVMstFundView
             Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
@@ -22,10 +54,6 @@ Namespace Services
             For Each order As DataRow In Table("FoCurOrderTrn").Select().Where(Function(r) OfFunds(r, funds) AndAlso Matches(r, {"qProductType", "FWD"}))
                 AddOrderRow(result, "FWD", order, Num(Stored(order, "DEV_FaceValue")), Stored(order, "SettledAmt"),
                             If(IsDBNull(Stored(order, "DEV_MaturityDate")), Stored(order, "MaturityDate"), Stored(order, "DEV_MaturityDate")), Num(Stored(order, "RefPriceRetail")))
-            Next
-            For Each order As DataRow In Table("FoLnkPositionTrn").Select().Where(Function(r) OfFunds(r, funds))
-                Dim principal As Double = If(Num(Stored(order, "PrincipalAmt")) <> 0, Num(Stored(order, "PrincipalAmt")), Num(Stored(order, "OrderPrincipalAmt")))
-                AddOrderRow(result, "LNK", order, principal, If(Num(Stored(order, "SettleAmount")) <> 0, Num(Stored(order, "SettleAmount")), principal), Stored(order, "MaturityDate"), Num(Stored(order, "StrikePrice")))
             Next
             result.AcceptChanges()
             Return result
