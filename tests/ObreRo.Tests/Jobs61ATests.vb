@@ -19,13 +19,16 @@ Public Class Jobs61ATests
 
     ' PORTFOLIO > Universal Product Transaction, Close, List Holding: the holdings of CPN2027 alone are
     ' listed, and the one picked loads its units. CPN2027 bought for FUND02 is listed among them as a
-    ' holding of its own, and closed in full it is listed no more.
+    ' holding of its own, and closed in full it is listed no more. A new product UPTJ7 opened for FUND01 is
+    ' picked again with the terms it was saved with, and its opening loaded from Edit and saved with other
+    ' units replaces itself: its one holding holds the new units.
     <Fact>
     Public Sub UniversalProductListHoldingListsTheStocksHoldings()
         SignIn()
         Dim uc As New UcRPUniversalProductTran
         Dim listed As List(Of String) = Nothing, units As String = Nothing
         Dim listedOpen As List(Of String) = Nothing, fundsOpen As List(Of String) = Nothing, unitsOpened As String = Nothing
+        Dim picked As Object() = Nothing, newHeld As List(Of String) = Nothing
         OpenTab(uc, "Universal Product Transaction", Sub()
                                                          uc.cmbStockCode.SetMyValue("CPN2027")
                                                          uc.txtUnit.Text = "40000"
@@ -58,8 +61,50 @@ Public Class Jobs61ATests
                                                                                       End Sub)
                                                          Press(uc, "btnHolding")
                                                          units = uc.txtUnit.Text
+                                                         uc.cmbTranType.SelectedIndex = 0
+                                                         uc.chkNew.Checked = True
+                                                         uc.txtNewStockCode.Text = "UPTJ7"
+                                                         uc.mmStockName.Text = "Universal product J7"
+                                                         uc.cmbAssetAccType.SetMyValue("ASSETA01")
+                                                         uc.cmbValMethod.SetMyValue("AMORT")
+                                                         uc.cmbExcelBasis.SelectedIndex = 3
+                                                         uc.txtInterestRate.Text = "0.05"
+                                                         uc.txtFrequency.Text = "6"
+                                                         uc.txtUnit.Text = "100000"
+                                                         uc.txtPrice.Text = "1"
+                                                         uc.gvUPT.SetRowCellValue(0, "qFundCode", "FUND01")
+                                                         uc.gvUPT.SetRowCellValue(0, "UnitFaceValue", 100000)
+                                                         Press(uc, "btnSave")
+                                                         uc.chkNew.Checked = False
+                                                         uc.cmbStockCode.SetMyValue("UPTJ7")
+                                                         picked = {uc.cmbAssetAccType.EditValue, uc.cmbValMethod.EditValue, uc.cmbExcelBasis.SelectedIndex, uc.txtInterestRate.Text, uc.txtFrequency.Text}
+                                                         uc.cmbTranType.SelectedIndex = 2
+                                                         WhenShown(Of FormGENTrnListing)(Sub(f)
+                                                                                             f.cmbStockCode.EditValue = "UPTJ7"
+                                                                                             Press(f, "btnSearch")
+                                                                                             f.gvTrnList.FocusedRowHandle = 0
+                                                                                             Press(f, "btnSelect")
+                                                                                         End Sub)
+                                                         Press(uc, "btnTrnList")
+                                                         uc.txtUnit.Text = "120000"
+                                                         uc.gvUPT.SetRowCellValue(0, "UnitFaceValue", 120000)
+                                                         Press(uc, "btnSave")
+                                                         uc.cmbTranType.SelectedIndex = 1
+                                                         WhenShown(Of FormGENHolding)(Sub(f)
+                                                                                          f.cmbStockCode.SetMyValue("UPTJ7")
+                                                                                          Press(f, "btnList")
+                                                                                          newHeld = ListedIn(f.gcUPT, "UnitFaceValue")
+                                                                                          f.gvUPT.SelectRow(0)
+                                                                                          Press(f, "btnSelect")
+                                                                                      End Sub)
+                                                         Press(uc, "btnHolding")
                                                      End Sub)
-        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_Saved, FendarenMultilingual.Class_EN_US.Str_Saved}, Messages.ToArray())
+        For Each table As String In {"aaAAASecuritySdf", "aaDerSecurityPdf", "BoAAAPositionTrn", "BoAAAPositionMstHst"}
+            AppServer.Store.Delete(table, "qStockCode", "UPTJ7")
+        Next
+        Assert.Equal(Enumerable.Repeat(FendarenMultilingual.Class_EN_US.Str_Saved, 4), Messages)
+        Assert.Equal(New Object() {"ASSETA01", "AMORT", 3, "0.05", "6"}, picked)
+        Assert.Equal(120000D, CDec(Assert.Single(newHeld)))
         Assert.Equal(2, listedOpen.Count)
         Assert.Equal({"FUND03", "FUND02"}, fundsOpen.ToArray())
         Assert.Equal(40000D, CDec(unitsOpened))

@@ -666,7 +666,9 @@ Public Class ScreensOfPiece6Tests
     ' less the expenses, and Save records it as a loan event of the account. Edit lists the account's
     ' drawdowns of the trade date alone, with the account, and the one chosen is loaded again. The
     ' drawdown opens the loan's position: O/S Holding lists it alone for the account, its principal
-    ' outstanding, and a payment installment picked from it takes its principal off.
+    ' outstanding, and a payment installment picked from it moves the next payment date on by the
+    ' loan's frequency (annual) and takes its principal off. Reversal of the installment and then the
+    ' drawdown takes them off the event list, and the account has no holding left.
     <Fact>
     Public Sub LoanDrawdownIsSaved()
         SignIn()
@@ -679,6 +681,7 @@ Public Class ScreensOfPiece6Tests
         Dim offered As List(Of String) = Nothing, listedEvents As List(Of String) = Nothing, listedAccounts As List(Of String) = Nothing
         Dim accountLoaded As String = Nothing, principalLoaded As Decimal
         Dim holdingsListed As List(Of String) = Nothing, principalListed As List(Of String) = Nothing, principalOS As String = Nothing, principalAfterPayment As String = Nothing
+        Dim paymentDates As Date() = Nothing, listedAfterReversal As List(Of String) = Nothing, holdingsAfterReversal As List(Of String) = Nothing
         Dim clickLink = Sub(caption As String)
                             Dim link As LinkLabel = UiDriver.AllControls(uc).OfType(Of LinkLabel)().First(Function(l) l.Text = caption)
                             GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
@@ -728,6 +731,7 @@ Public Class ScreensOfPiece6Tests
                                                                             End Sub)
                                             uc.btnHolding.PerformClick()
                                             principalOS = uc.lblPrincipalOS.Text
+                                            paymentDates = {uc.dtpLPD.DateTime, uc.dtpNPD.DateTime}
                                             uc.calcPrincipalAmt.Value = 200000D
                                             uc.calcInterestAmt.Value = 6000D
                                             uc.btnSave.PerformClick()
@@ -739,6 +743,33 @@ Public Class ScreensOfPiece6Tests
                                                                             End Sub)
                                             uc.btnHolding.PerformClick()
                                             principalAfterPayment = uc.lblPrincipalOS.Text
+                                            Dim reverse = Sub(f As FormRLTransactionList, code As String, tradeDate As Date)
+                                                              f.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                                              f.cmbTranCode.SetMyValue(code)
+                                                              f.dtpTradeDate.EditValue = tradeDate
+                                                              f.btnList.PerformClick()
+                                                              f.gvLoanTran.SetRowCellValue(0, "Select", True)
+                                                              f.btnReverse.PerformClick()
+                                                          End Sub
+                                            WhenShown(Of FormRLTransactionList)(Sub(f)
+                                                                                    reverse(f, "LP", uc.dtpTradeDate.DateTime)
+                                                                                    reverse(f, "LD", New Date(2026, 11, 2))
+                                                                                    f.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                                                                    f.cmbTranCode.SetMyValue("LD")
+                                                                                    f.dtpTradeDate.EditValue = New Date(2026, 11, 2)
+                                                                                    f.btnList.PerformClick()
+                                                                                    listedAfterReversal = ListedIn(f.gcLoanTran, "qEventTrxID")
+                                                                                    f.Close()
+                                                                                End Sub)
+                                            clickLink("Reversal")
+                                            WhenShown(Of FormRLLoanHolding)(Sub(f)
+                                                                                f.cmbLoanAccCode.SetMyValue("LOANAC02")
+                                                                                f.btnList.PerformClick()
+                                                                                holdingsAfterReversal = ListedIn(f.gcLoan, "qMasterID")
+                                                                                f.Close()
+                                                                            End Sub)
+                                            clickLink("Payment Installment")
+                                            uc.btnHolding.PerformClick()
                                         End Sub)
         Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LOANAC01", "LOANAC02", "LN2026003"})
         Assert.Equal("", fundAfterRefusal)
@@ -762,7 +793,10 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(1000000D, CDec(principalListed.Single()))
         Assert.Equal("1,000,000.00", principalOS)
         Assert.Equal("800,000.00", principalAfterPayment)
-        Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!", "Record(s) Save!"}, Messages.ToArray())
+        Assert.Equal({New Date(2026, 1, 3), New Date(2027, 1, 4)}, paymentDates)
+        Assert.Empty(listedAfterReversal)
+        Assert.Empty(holdingsAfterReversal)
+        Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!", "Record(s) Save!", "Reversal Done!", "Reversal Done!"}, Messages.ToArray())
     End Sub
     ' Loan > Approval: List shows the applications pending or rejected applied for within the dates,
     ' with the borrower's name, and sums them by status; Reject answered No leaves the focused one

@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of BoAAAPositionTrnRow)
 
             Public Sub New()
-                MyBase.New("BoAAAPositionTrn", "AccDate", GetType(DateTime), "ExchgRateSF", GetType(String), "LCD", GetType(DateTime), "MaturityDate", GetType(DateTime), "NCD", GetType(DateTime), "OtherFee", GetType(Decimal), "PayDate", GetType(DateTime), "Remarks", GetType(String), "SCGrossProceed", GetType(Decimal), "SCNetProceed", GetType(Decimal), "TradeDate", GetType(DateTime), "TranPrice", GetType(Decimal), "TranYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String))
+                MyBase.New("BoAAAPositionTrn", "AccDate", GetType(DateTime), "CapProcDate", GetType(DateTime), "ExchgRateSF", GetType(String), "LCD", GetType(DateTime), "MaturityDate", GetType(DateTime), "NCD", GetType(DateTime), "OtherFee", GetType(Decimal), "ParcelAveFlag", GetType(String), "PayDate", GetType(DateTime), "Remarks", GetType(String), "SCGrossProceed", GetType(Decimal), "SCNetProceed", GetType(Decimal), "TradeDate", GetType(DateTime), "TranPrice", GetType(Decimal), "TranYTM", GetType(Decimal), "UnitFaceValue", GetType(Decimal), "ValMethod", GetType(String), "qCPCode", GetType(String), "qEventTrxID", GetType(String), "qFundCode", GetType(String), "qInvType", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String))
             End Sub
 
             Public Function NewBoAAAPositionTrnRow() As BoAAAPositionTrnRow

@@ -96,7 +96,7 @@ Namespace RS_UtilityService
         <OperationContract()>
         Function GetTranInvType(ByVal qFundCode As String, ByVal qStockCode As String, ByVal productType As String, ByVal tradeDate As Date, ByVal trnCode As String, ByVal isBuy As Boolean) As String
         <OperationContract()>
-        Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Integer = 0, Optional ByVal p18 As Integer = 0) As Boolean
+        Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Double = 0, Optional ByVal p18 As Integer = 0) As Boolean
         <OperationContract(Name:="DownloadFile")>
         Function DownloadFileBytes(ByVal folder As String, ByVal fileName As String) As Byte()
         <OperationContract(Name:="UploadFile")>

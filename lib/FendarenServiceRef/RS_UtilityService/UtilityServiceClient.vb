@@ -192,7 +192,7 @@ Namespace RS_UtilityService
             Return Channel.GetTranInvType(qFundCode, qStockCode, productType, tradeDate, trnCode, isBuy)
         End Function
 
-        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Integer = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
+        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Double = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
             Return Channel.AutoCreateSecurity(qStockCode, stockName, description, productType, assetClass, qCPCode, currencyCode, p8, p9, p10, p11, p12, p13, p14, p15, p16, p17, p18)
         End Function
 

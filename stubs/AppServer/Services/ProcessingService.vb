@@ -271,13 +271,13 @@ Namespace Services
         ''' each event's accounting date: the principal outstanding (a drawdown and an interest capitalised add their
         ''' principal, the other events take theirs off), the interest rate of the latest event giving one, the payment
         ''' dates of the latest drawdown or installment, the account's maturity, and the interest, capitalised interest,
-        ''' penalty and handling fees paid so far.
+        ''' penalty and handling fees paid so far; an event reversed counts for nothing.
         ''' </summary>
-        Private Shared Sub BookLoanPosition(ByVal masterID As String)
+        Friend Shared Sub BookLoanPosition(ByVal masterID As String)
             Delete("BoAAAPositionMstHst", "qMasterID", masterID)
             Dim principal, intPaid, intCapitalised, penaltyPaid, feesPaid As Double
             Dim rate, lcd, ncd As Object
-            For Each evt As DataRow In PlainRows("BoAAAPositionTrn", "qMasterID", masterID).Select("", "AccDate, qEventTrxID")
+            For Each evt As DataRow In PlainRows("BoAAAPositionTrn", "qMasterID", masterID).Select("", "AccDate, qEventTrxID").Where(Function(e) Not Reversed(e))
                 Dim code As String = Text(evt("qTrnCode"))
                 principal += If(code = "LD" OrElse code = "LK", 1, -1) * Num(evt("UnitFaceValue"))
                 If code = "LK" Then

@@ -40,16 +40,25 @@ Namespace Services
             ' product's terms as List Holding and the close read them back (type, dates, rates, day count, frequency,
             ' payment formula, valuation, investment type, currency), at its cost; a close (GC, its units sent negative) takes
             ' its units off the position of the row (qMasterID) from the accounting date, and its cost in proportion.
+            ' A transaction loaded again from the listing (its qEventTrxID) is replaced, keeping its id, position and
+            ' parcel; an opening is kept with what the listing reads back, and keeps its product's terms on the
+            ' product's security rows, where the screen reads them when the product is picked.
             For Each row As DataRow In DtTempPT.Rows
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
-                Dim sEventID As String = NextNo("GEN")
-                Dim sMasterID As String = If(TrnCode = "GO" OrElse Not DtTempPT.Columns.Contains("qMasterID"), sEventID, Text(row("qMasterID")))
+                Dim edited As DataRow = If(DtTempPT.Columns.Contains("qEventTrxID") AndAlso Text(row("qEventTrxID")) <> "", StoreRows("BoAAAPositionTrn", "qEventTrxID", Text(row("qEventTrxID"))).Select().FirstOrDefault(), Nothing)
+                Dim sEventID As String = If(edited Is Nothing, NextNo("GEN"), Text(edited("qEventTrxID")))
+                Dim sMasterID As String = If(edited IsNot Nothing, Text(edited("qMasterID")), If(TrnCode = "GO" OrElse Not DtTempPT.Columns.Contains("qMasterID"), sEventID, Text(row("qMasterID"))))
+                Dim sParcelID As String = If(edited Is Nothing, ParcelID, Text(edited("ParcelID")))
                 Dim units As Double = Num(row("UnitFaceValue"))
-                Insert("BoAAAPositionTrn", "qEventTrxID", sEventID, "qMasterID", sMasterID, "ParcelID", ParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN", "qDerType", DerType, "qTrnCode", TrnCode,
-                       "TradeDate", TradeDate, "AccDate", AccDate, "SettleDate", SettleDate, "MaturityDate", MaturityDate, "PurchaseDate", PurchaseDate, "qCPCode", TradeCP, "RiskCPCode", RiskCP, "SettCurrency", Currency,
-                       "UnitFaceValue", units, "TranPrice", Num(Price), "GrossProceed", Num(row("GrossProceed")), "Expenses", Num(row("Expenses")), "NetProceed", Num(row("NetProceed")), "Remarks", mmRemarks)
+                Upsert("BoAAAPositionTrn", 1, "qEventTrxID", sEventID, "qMasterID", sMasterID, "ParcelID", sParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN", "qDerType", DerType, "qTrnCode", TrnCode,
+                       "TradeDate", TradeDate, "AccDate", AccDate, "PayDate", SettleDate, "MaturityDate", MaturityDate, "PurchaseDate", PurchaseDate, "qCPCode", TradeCP, "RiskCPCode", RiskCP, "SettCurrency", Currency,
+                       "UnitFaceValue", units, "TranPrice", Num(Price), "TranYTM", Num(Yield), "SCGrossProceed", Num(row("GrossProceed")), "OtherFee", Num(row("Expenses")), "SCNetProceed", Num(row("NetProceed")), "Remarks", mmRemarks,
+                       "ParcelAveFlag", ParcelAve, "qInvType", InvType, "ValMethod", ValMethod, "LCD", LCD, "NCD", NCD, "CapProcDate", FirstPmtDate)
                 If TrnCode = "GO" Then
-                    Upsert("BoAAAPositionMstHst", 2, "qMasterID", sMasterID, "HistoryDate", AccDate.Date, "ParcelID", ParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN",
+                    If edited IsNot Nothing Then Delete("BoAAAPositionMstHst", "qMasterID", sMasterID)
+                    Upsert("aaAAASecuritySdf", 1, "qStockCode", NewStockCode, "ValMethod", ValMethod)
+                    Upsert("aaDerSecurityPdf", 1, "qStockCode", NewStockCode, "iFrecuency", Frequency, "dtLCD", LCD, "dtNCD", NCD, "MaturityDate", MaturityDate)
+                    Upsert("BoAAAPositionMstHst", 2, "qMasterID", sMasterID, "HistoryDate", AccDate.Date, "ParcelID", sParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN",
                            "DerType", DerType, "qInvType", If(InvType, ""), "ValMethod", If(ValMethod, ""), "iCalcMethod", PmtFormula, "Basis", ExcelBasis, "Frequency", If(Frequency, ""), "fIntRate", If(InterestRate, ""),
                            "StockCurrency", Currency, "PurchaseDate", PurchaseDate, "PurchaseYTM", Num(Yield), "LCD", LCD, "NCD", NCD, "MaturityDate", MaturityDate, "UnitFaceValue", units, "CostSC", -Num(row("NetProceed")))
                 ElseIf TrnCode = "GC" Then

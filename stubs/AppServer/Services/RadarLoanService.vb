@@ -127,8 +127,12 @@ Namespace Services
 
         Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
             ' The loan events of the account (LoanEVT keeps it in ContractNote) and fund asked ("%%" any) of
-            ' that transaction code traded on that date.
-            Return FilteredBetween(Table("BoAAAPositionTrn").Clone(), "TradeDate", TradeDate, TradeDate, "ContractNote", LoanAccCode, "qFundCode", arg2, "qTrnCode", TranCode)
+            ' that transaction code traded on that date, but those reversed.
+            Dim events As DataTable = FilteredBetween(Table("BoAAAPositionTrn").Clone(), "TradeDate", TradeDate, TradeDate, "ContractNote", LoanAccCode, "qFundCode", arg2, "qTrnCode", TranCode)
+            For Each row As DataRow In events.Select().Where(AddressOf Reversed)
+                events.Rows.Remove(row)
+            Next
+            Return events
         End Function
 
         ''' <summary>The text of a payment structure code (the place in Loan Approval's payment structure list:
@@ -144,8 +148,18 @@ Namespace Services
         End Function
 
         Public Function ReverseLoanEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date, ByVal RevDate As Date) As Boolean Implements IRadarLoanService.ReverseLoanEvent
-            Save(ToTable)
-            Return True
+            ' Each event ticked is marked reversed on the accounting date, so it leaves the event lists, and its loan's
+            ' position is booked again from the events left; True when an event was reversed (none is when none was ticked).
+            Dim reversed As Integer = 0
+            For Each sent As DataRow In ToTable.Rows
+                Dim eventID As String = Text(sent("qEventTrxID"))
+                Dim stored As DataRow = StoreRows("BoAAAPositionTrn", "qEventTrxID", eventID).Select().FirstOrDefault()
+                If eventID = "" OrElse stored Is Nothing Then Continue For
+                Upsert("BoAAAPositionTrn", 1, "qEventTrxID", eventID, "ReversalFlag", 1, "RevDate", RevAccDate)
+                ProcessingService.BookLoanPosition(Text(stored("qMasterID")))
+                reversed += 1
+            Next
+            Return reversed > 0
         End Function
 
         Public Sub UpdateBorrowerCode(ByVal DTBorrower As DSProLonBo.BoLonBorrowerSdfDataTable) Implements IRadarLoanService.UpdateBorrowerCode

@@ -231,12 +231,15 @@ Namespace Services
             Return If(Find("qInvType", "aaAAAFundSdf", "qFundCode", qFundCode), "")
         End Function
 
-        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Integer = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
-            ' The new code among the securities (approved unless p12 is False, when it waits for approval: Inactive 99, as
-            ' the deal screens read it) and, for a derivative (asset class DEV), its derivative row linked to itself, of the
-            ' derivative type p10, with its counterparty, currency and currency pair (p16), where the deal saves look it up.
-            Upsert("aaAAASecuritySdf", 1, "qStockCode", qStockCode, "StockName", stockName, "qProductType", productType, "qAssetClass", assetClass, "StockCurrency", currencyCode, "Inactive", If(p12, 0, 99))
-            If assetClass = "DEV" Then Upsert("aaDerSecurityPdf", 1, "qStockCode", qStockCode, "qDerLink", qStockCode, "qDerType", p10, "qCPCode", qCPCode, "DerDescription", description, "Description", description, "qCurrencyCode", currencyCode, "qCurrencyPair", p16)
+        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Double = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
+            ' The new code among the securities, of the asset account type p8 (approved unless p12 is False, when it waits
+            ' for approval: Inactive 99, as the deal screens read it) and, for a derivative (asset class DEV), its derivative
+            ' row linked to itself, of the derivative type p10, with its counterparty, currency, currency pair (p16),
+            ' calculation method or payment formula (p15), interest rate (p17) and day count basis (p18, -1 for none),
+            ' where the deal saves and the screens look it up.
+            Upsert("aaAAASecuritySdf", 1, "qStockCode", qStockCode, "StockName", stockName, "qProductType", productType, "qAssetClass", assetClass, "StockCurrency", currencyCode, "Inactive", If(p12, 0, 99), "qAssetAccType", p8)
+            If assetClass = "DEV" Then Upsert("aaDerSecurityPdf", 1, "qStockCode", qStockCode, "qDerLink", qStockCode, "qDerType", p10, "qCPCode", qCPCode, "DerDescription", description, "Description", description, "qCurrencyCode", currencyCode, "qCurrencyPair", p16,
+                                              "iCalcMethod", p15, "fIntRate", p17, "Basis", If(p18 < 0, Nothing, CObj(p18)))
             Return True
         End Function
 
