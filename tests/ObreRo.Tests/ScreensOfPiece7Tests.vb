@@ -463,20 +463,20 @@ Public Class ScreensOfPiece7Tests
 
     ' PORTFOLIO > Reasonable Check: the company settings choose the checks; those switched off hide
     ' their tabs, those on list the server's results when the window shows; Generate reads the
-    ' valuation check again for the cycle picked and the transaction checks of the value date, and says
-    ' it is done; a fund double-clicked lists its holdings of that date and cycle valued incompletely,
+    ' valuation check again for the cycle picked, the transactions traded on the value date beside their
+    ' market price and each fund's holdings of the two dates beside its transactions between them, and
+    ' says it is done; a fund double-clicked lists its holdings of that date and cycle valued incompletely,
     ' each with the check it failed.
     <Fact>
     Public Sub ReasonableCheckListsTheChecksSwitchedOnForTheCyclePicked()
         SignIn()
-        Dim settings As New Dictionary(Of String, String) From {{"EODCheckNAV", "True"}, {"EODCheckValuation", "True"}, {"EODCheckHolding", "False"}, {"EODCheckTran", "True"}, {"EODCheckCorpEvt", "False"}}
+        Dim settings As New Dictionary(Of String, String) From {{"EODCheckNAV", "True"}, {"EODCheckValuation", "True"}, {"EODCheckHolding", "True"}, {"EODCheckTran", "True"}, {"EODCheckCorpEvt", "False"}}
+        Dim stored As Dictionary(Of String, String) = settings.Keys.ToDictionary(Function(k) k, Function(k) CStr(StoreRows("_Setting", "S_Name = '" & k & "'")(0)("S_Value")))
         For Each s In settings
             StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = s.Value
         Next
         Dim navFunds As List(Of String) = Nothing, firstCycle As List(Of String) = Nothing, secondCycle As List(Of String) = Nothing
-        Dim hidden As Boolean() = Nothing, incomplete As DataTable = Nothing, tranChecks As List(Of String) = Nothing
-        AppServer.Store.Insert("sp_GetTranMVCheck", "qEventTrxID", "TMV61D01", "TradeDate", New Date(2026, 3, 16))
-        AppServer.Store.Insert("sp_GetTranMVCheck", "qEventTrxID", "TMV61D02", "TradeDate", New Date(2026, 3, 2))
+        Dim hidden As Boolean() = Nothing, incomplete As DataTable = Nothing, tranChecks As DataTable = Nothing, holdingChecks As DataTable = Nothing
         Try
             Dim frmC As New ObreRo.FormCheckTran(0)
             OpenDialog(frmC, Sub()
@@ -485,11 +485,15 @@ Public Class ScreensOfPiece7Tests
                                  navFunds = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridControl2"), "qFundCode")
                                  Dim valuation = Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridValChk")
                                  firstCycle = ListedIn(valuation, "qFundCode")
+                                 frmC.dtpLstValDate.DateTime = New Date(2026, 12, 1)
+                                 frmC.DateEditValDate.DateTime = New Date(2026, 12, 10)
+                                 Press(frmC, "BtnGenerate")
+                                 tranChecks = CType(Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridControl1").DataSource, DataTable).Copy()
+                                 holdingChecks = CType(Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridHolding").DataSource, DataTable).Copy()
                                  Find(Of DevExpress.XtraEditors.LookUpEdit)(frmC, "CmbCycle").EditValue = "1"
                                  frmC.DateEditValDate.DateTime = New Date(2026, 3, 16)
                                  Press(frmC, "BtnGenerate")
                                  secondCycle = ListedIn(valuation, "qFundCode")
-                                 tranChecks = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(frmC, "GridControl1"), "qEventTrxID")
                                  WhenShown(Of ObreRo.FormIncompleteValListting)(Sub(f)
                                                                                      Application.DoEvents()
                                                                                      incomplete = CType(f.gcValChk.DataSource, DataTable)
@@ -504,21 +508,26 @@ Public Class ScreensOfPiece7Tests
                                  End While
                              End Sub)
         Finally
-            For Each s In settings
-                StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = ""
+            For Each s In stored
+                StoreRows("_Setting", "S_Name = '" & s.Key & "'")(0)("S_Value") = s.Value
             Next
-            AppServer.Store.Delete("sp_GetTranMVCheck", "qEventTrxID", "TMV61D01")
-            AppServer.Store.Delete("sp_GetTranMVCheck", "qEventTrxID", "TMV61D02")
         End Try
-        Assert.Equal({False, False, True, False, True}, hidden)
+        Assert.Equal({False, False, False, False, True}, hidden)
         Assert.Equal({"FUND01", "FUND02"}, navFunds)
-        Assert.Equal({"TMV61D01"}, tranChecks)
+        Dim traded As DataRow = tranChecks.Select("qEventTrxID = 'J45CEQT01'").Single()
+        Assert.Equal({13D, 65000D}, {CDec(traded("Marketprice")), CDec(traded("Marketvalue"))})
+        Assert.Equal("1.54", CStr(traded("perc")))
+        Assert.Empty(tranChecks.Select("qEventTrxID = 'J45CEQT02'"))
+        Dim bought As DataRow = holdingChecks.Select("FundCode = 'FUND03'").Single(), kept As DataRow = holdingChecks.Select("FundCode = 'FUND04'").Single()
+        Assert.Equal({0D, 30000D, 294000D, 0D}, {CDec(bought("BFUnitFaceValue")), CDec(bought("TranUnitFaceValue")), CDec(bought("TranCost")), CDec(bought("CurUnitFaceValue"))})
+        Assert.Equal({"CHECK", "OK"}, {CStr(bought("Check")), CStr(kept("Check"))})
+        Assert.Equal({4960000D, 0D, 4960000D}, {CDec(kept("BFUnitFaceValue")), CDec(kept("TranUnitFaceValue")), CDec(kept("CurUnitFaceValue"))})
         Assert.Equal({"FUND01"}, firstCycle)
         Assert.Equal({"FUND02"}, secondCycle)
         Assert.Equal({"PMH90000001", "PMH90000002"}, incomplete.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qMasterID"))).OrderBy(Function(m) m).ToArray())
         Assert.Equal("Last Available Valuation", CStr(incomplete.Select("qMasterID = 'PMH90000001'")(0)("CheckType")))
         Assert.Equal("Incomplete Valuation", CStr(incomplete.Select("qMasterID = 'PMH90000002'")(0)("CheckType")))
-        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_Done}, Messages)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_Done, FendarenMultilingual.Class_EN_US.Str_Done}, Messages)
     End Sub
 
     ' PORTFOLIO > Equity Impairment: Enquiry lists the equity holdings of all funds, then of the fund

@@ -27,8 +27,22 @@ Namespace Services
         End Function
 
         Public Function CheckTranMV(ByVal DateEditValDate As Date) As DsProRskMo.sp_GetTranMVCheckDataTable Implements ISDFSODEODService.CheckTranMV
-            ' The stored checks of the transactions traded on the value date.
-            Return Filtered(New DsProRskMo.sp_GetTranMVCheckDataTable, "TradeDate", DateEditValDate.Date)
+            ' The transactions traded on the value date, but those reversed, each beside its stock's market price (the
+            ' last stored up to that date, where one is): its market value at that price, and how far its price is from
+            ' it (perc, in %).
+            Dim result As New DsProRskMo.sp_GetTranMVCheckDataTable With {.TableName = "BoAAAPositionTrn"}
+            RowsWhere(result, Function(r) InRange(r, "TradeDate", DateEditValDate, DateEditValDate) AndAlso Not Reversed(r))
+            result.TableName = "sp_GetTranMVCheck"
+            For Each row As DataRow In result.Rows
+                Dim price As Double = Table("aaAAAPriceSdf").Select().Where(Function(p) Same(p("qStockCode"), row("qStockCode")) AndAlso InRange(p, "PriceDate", Date.MinValue, DateEditValDate)) _
+                    .OrderByDescending(Function(p) CDate(ToType(p("PriceDate"), GetType(Date)))).Select(Function(p) Num(p("Price"))).FirstOrDefault()
+                If price = 0 Then Continue For
+                row("Marketprice") = price
+                row("Marketvalue") = Num(row("UnitFaceValue")) * price
+                row("perc") = Math.Round((Num(row("TranPrice")) - price) / price * 100, 2).ToString("0.00", Globalization.CultureInfo.InvariantCulture)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function CycleSODCheck(ByVal Cycle As Integer, ByVal IsEOD As Boolean, ByRef ErrMsg As String) As Boolean Implements ISDFSODEODService.CycleSODCheck
@@ -49,7 +63,28 @@ Namespace Services
         End Function
 
         Public Function GetCheckHolding(ByVal LstValDate As Date, ByVal ValDate As Date, ByVal FundCode As String) As DsProGenBo.sp_BoHoldingCheckDataTable Implements ISDFSODEODService.GetCheckHolding
-            Return Filtered(New DsProGenBo.sp_BoHoldingCheckDataTable, "qFundCode", FundCode)
+            ' Each fund's (the fund asked, "%%" any) units and cost held on the last value date (BF) and on the value date
+            ' (Cur), and the units and cost (the net proceed, signed as the units) of its transactions accounted after the
+            ' one up to the other (Tran), but those reversed; the check is OK where the units brought forward and traded
+            ' make up those held, else CHECK.
+            Dim brought As DataRow() = HoldingsOn(LstValDate), held As DataRow() = HoldingsOn(ValDate)
+            Dim traded As DataRow() = Table("BoAAAPositionTrn").Select().Where(Function(r) InRange(r, "AccDate", LstValDate.AddDays(1), ValDate) AndAlso Not Reversed(r)).ToArray()
+            Dim result As New DsProGenBo.sp_BoHoldingCheckDataTable
+            For Each fund As String In brought.Concat(held).Concat(traded).Select(Function(r) If(Text(r("qFundCode")), "")).Distinct().Where(Function(f) f <> "" AndAlso (AllOr(FundCode) Is Nothing OrElse Same(f, FundCode))).OrderBy(Function(f) f)
+                Dim total As Func(Of DataRow(), String, Double) = Function(rows, column) rows.Where(Function(r) Same(r("qFundCode"), fund)).Sum(Function(r) Num(r(column)))
+                Dim row As DataRow = result.NewRow()
+                row("FundCode") = fund
+                row("BFUnitFaceValue") = total(brought, "UnitFaceValue")
+                row("BFCost") = total(brought, "CostSC")
+                row("TranUnitFaceValue") = total(traded, "UnitFaceValue")
+                row("TranCost") = traded.Where(Function(r) Same(r("qFundCode"), fund)).Sum(Function(r) Math.Sign(Num(r("UnitFaceValue"))) * Math.Abs(Num(r("SCNetProceed"))))
+                row("CurUnitFaceValue") = total(held, "UnitFaceValue")
+                row("CurCost") = total(held, "CostSC")
+                row("Check") = If(Math.Abs(total(brought, "UnitFaceValue") + total(traded, "UnitFaceValue") - total(held, "UnitFaceValue")) < 0.005, "OK", "CHECK")
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCorpEvtcheck(ByVal DateEditValDate As Date) As DsProGenUp.sp_CorpEvtCheck2SecurityExerciseDataTable Implements ISDFSODEODService.GetCorpEvtcheck
