@@ -236,7 +236,7 @@ Public Class EquityOrderScreensTests
         Dim saved As DataRow() = AppServer.Store.Table("BoAAAPositionTrn").Select("qStockCode = '" & stockCode & "'", "qFundCode")
         Assert.Equal({"FUND01", "FUND02"}, saved.Select(Function(r) CStr(r("qFundCode"))).ToArray())
         Assert.Equal({600.0, 400.0}, saved.Select(Function(r) CDbl(r("UnitFaceValue"))).ToArray())
-        Assert.Equal({-918.0, -612.0}, saved.Select(Function(r) CDbl(r("NetProceed"))).ToArray())
+        Assert.Equal({-918.0, -612.0}, saved.Select(Function(r) CDbl(r("SCNetProceed"))).ToArray())
         Assert.All(saved, Sub(r)
                               Assert.Equal("GO", CStr(r("qTrnCode")))
                               Assert.Equal(CStr(saved(0)("ParcelID")), CStr(r("ParcelID")))
