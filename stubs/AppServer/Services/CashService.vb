@@ -24,7 +24,13 @@ Namespace Services
         End Sub
 
         Public Sub BatchPlacementReversal(ByVal DTCashRev As DataTable, ByVal ceRevBackDated As Boolean) Implements ICashService.BatchPlacementReversal
-            Save(DTCashRev)
+            ' The placements ticked (Select) are marked reversed (ReversalFlag 1) where their cash events are kept (BoCshEventTrn),
+            ' so they leave the lists of placements, reversed on their trade date when back-dated, else on the business date (RevDate).
+            For Each row As DataRow In DTCashRev.Rows
+                If Not IsDBNull(row("Select")) AndAlso CBool(row("Select")) AndAlso Find("qEventTrxID", "BoCshEventTrn", "qEventTrxID", row("qEventTrxID")) IsNot Nothing Then
+                    Upsert("BoCshEventTrn", 1, "qEventTrxID", row("qEventTrxID"), "ReversalFlag", 1, "RevDate", If(ceRevBackDated, row("TradeDate"), Calendar.BizDate(0, 0)))
+                End If
+            Next
         End Sub
 
         Public Function CancelCashReservation(ByVal DTCsh As DataTable, ByRef Msg As String) As Boolean Implements ICashService.CancelCashReservation
@@ -51,7 +57,8 @@ Namespace Services
         End Function
 
         Public Function DownloadMaturity(ByVal Currency As String, ByVal BizDate As Date, ByVal BizDate2 As Date, ByVal LazBizDate As Date, ByVal SecDesc As String, ByVal FundCode As String, ByVal Trustee As String, ByVal U_ID As String) As DataTable Implements ICashService.DownloadMaturity
-            ' The maturing placements of the currency (and fund and financial institution, when given), amounts, flag and dates typed,
+            ' The placements of the currency (and fund and financial institution, when given) maturing after the last business date
+            ' (LazBizDate) up to the business date (BizDate2), so those falling due on the days between mature today; amounts, flag and dates typed,
             ' each with the columns of a placement row that the screen lists, re-places and adds new placements to: where the
             ' store keeps none, its roll-over flag (0, not rolled over), settlement currency (the placement's), issuer (its
             ' financial institution's), transaction code (FP for a fixed deposit type, else RP), product type (CSH), custodian
@@ -65,7 +72,7 @@ Namespace Services
                 If {"SettFlag", "CshRollOverFlag"}.Contains(column.ColumnName) Then column.DataType = GetType(Integer)
                 If column.ColumnName.EndsWith("Date") Then column.DataType = GetType(Date)
             Next
-            Filtered(result, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc)
+            FilteredBetween(result, "MaturityDate", LazBizDate.AddDays(1), BizDate2, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc)
             For Each row As DataRow In result.Rows
                 Dim fund As String = Text(row("qFundCode"))
                 Dim fill = Sub(column As String, value As Object)

@@ -123,8 +123,11 @@ Namespace Services
         End Function
 
         Public Function GetCashProjection(ByVal Adtdate As Date, ByVal FundCode As String, ByVal CycleID As Integer) As DsProCshFo.sp_GenCashProjectionDataTable Implements IRadarCashService.GetCashProjection
-            ' The fund's (or every fund's, "%%") flows settling on the date sent.
-            Return FilteredBetween(New DsProCshFo.sp_GenCashProjectionDataTable, "SetDate", Adtdate, Adtdate, "qFundCode", FundCode)
+            ' The fund's (or every fund's, "%%") projected flows falling on the date sent, of every currency.
+            Dim result As New DsProCshFo.sp_GenCashProjectionDataTable
+            result.Merge(ProjectedFlows(FundCode, Adtdate, Adtdate, Nothing), True, MissingSchemaAction.Ignore)
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetCashProjectionSummary(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummary
@@ -133,7 +136,7 @@ Namespace Services
 
         Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
             ' The fund's projected flows in the currency asked settling between the dates, each with its category and
-            ' sum (typed, as the drill-down takes it). The stored flows hold no settlement flag: the flag sent (0) is not applied.
+            ' sum (typed, as the drill-down takes it). The cash deals hold no settlement flag: the flag sent (0) is not applied.
             Dim result As New DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable
             For Each flow As DataRow In ProjectedFlows(v, bizDate, bizDate2, Nothing).Select()
                 If Same(flow("StockCurrency"), If(v2, "")) Then result.Rows.Add(flow("Category"), Text(flow("TotalSum")), flow("qFundCode"))
@@ -153,20 +156,57 @@ Namespace Services
         End Function
 
         ''' <summary>
-        ''' The projected cash flows (sp_GenCashProjection) of the fund ("%%" every fund) settling from one date to
-        ''' the other; of the company's global currency (local, 0) or of the others (foreign, 1) where that is asked.
+        ''' The projected cash flows (sp_GenCashProjection) of the fund ("%%" every fund; by its code, or by its name, as the
+        ''' summary sends it: its fund look-up's text) from one date to the other; of the company's global currency (local, 0)
+        ''' or of the others (foreign, 1) where that is asked. They are the fund's cash
+        ''' deals (BoCshEventTrn, as Cash Deal Entry keeps them; not one reversed, nor a banker's acceptance's sale, HS): a deal
+        ''' pays its amount out on its trade date (Type Settlement) and takes it back with its interest on its maturity date
+        ''' (Type Maturity). Each flow carries its amount in the deal's currency (AmountSC, the summary's TotalSum) and in the
+        ''' fund's (AmountFC, at the fund currency's rate to the deal's on the day), its direction (Category Inflow or Outflow)
+        ''' and the deal's ID, code and institution; a deal's flows keep no cash flow record of their own (qCshID).
         ''' </summary>
         Private Function ProjectedFlows(ByVal fundCode As String, ByVal fromDate As Date, ByVal toDate As Date, ByVal foreignIndex As Integer?) As DataTable
             Dim globalCurrency As String = Setting("GlobalCurrency")
-            Return RowsWhere(Table("sp_GenCashProjection").Clone(), Function(r) Matches(r, {"qFundCode", AllOr(fundCode)}) AndAlso InRange(r, "SetDate", fromDate, toDate) AndAlso
-                                 (Not foreignIndex.HasValue OrElse Same(r("StockCurrency"), globalCurrency) = (foreignIndex.Value = 0)))
+            Dim flows As New DataTable("sp_GenCashProjection")
+            For Each column As DataColumn In New DsProCshFo.sp_GenCashProjectionDataTable().Columns
+                flows.Columns.Add(column.ColumnName, column.DataType)
+            Next
+            flows.Columns.Add("Category", GetType(String))
+            flows.Columns.Add("TotalSum", GetType(Decimal))
+            For Each deal As DataRow In Table("BoCshEventTrn").Select()
+                Dim fund As String = Text(deal("qFundCode")), currency As String = Text(deal("SettCurrency"))
+                If (AllOr(fundCode) IsNot Nothing AndAlso Not Same(fund, fundCode) AndAlso Not Same(Desc("FundName", "aaAAAFundSdf", "qFundCode", fund), fundCode)) OrElse Reversed(deal) OrElse Matches(deal, {"qTrnCode", "HS"}) OrElse
+                   (foreignIndex.HasValue AndAlso Same(currency, globalCurrency) <> (foreignIndex.Value = 0)) Then Continue For
+                Dim amount As Decimal = CDec(Num(deal("UnitFaceValue")))
+                For Each leg As Tuple(Of String, String, Decimal) In {Tuple.Create("TradeDate", "Settlement", -amount), Tuple.Create("MaturityDate", "Maturity", amount + CDec(Num(deal("Interest"))))}
+                    If Not InRange(deal, leg.Item1, fromDate, toDate) Then Continue For
+                    Dim day As Date = CDate(ToType(deal(leg.Item1), GetType(Date))).Date
+                    Dim rate As Decimal = New UtilityService().GetExchangeRate(day, Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", fund), currency, 1, "F", 3)
+                    Dim flow As DataRow = flows.NewRow()
+                    flow("qFundCode") = fund
+                    flow("FundName") = Desc("FundName", "aaAAAFundSdf", "qFundCode", fund)
+                    flow("SetDate") = day
+                    flow("StockCurrency") = currency
+                    flow("AmountSC") = leg.Item3
+                    flow("TotalSum") = leg.Item3
+                    If rate <> 0 Then flow("AmountFC") = Math.Round(leg.Item3 / rate, 2)
+                    flow("Type") = leg.Item2
+                    flow("Category") = If(leg.Item3 < 0, "Outflow", "Inflow")
+                    flow("qTranID") = deal("qEventTrxID")
+                    flow("qTrnCode") = deal("qTrnCode")
+                    flow("qCPCode") = deal("qCPCode")
+                    flows.Rows.Add(flow)
+                Next
+            Next
+            flows.AcceptChanges()
+            Return flows
         End Function
 
         Public Function GetCashTrnListingByFundAndDate(ByVal szFundCode As String, ByVal Trad As Date) As DataTable Implements IRadarCashService.GetCashTrnListingByFundAndDate
             ' The cash deals entered (the cash events Cash Deal Entry's saves keep) of the fund ("%%"
             ' for every fund) traded on the date asked, with the columns the listing and its edit read,
             ' typed (no custodian fee is kept with a deal: 0). A banker's acceptance's sale (HS, which
-            ' Sell BA books) is no deal of its own: it is left out.
+            ' Sell BA books) is no deal of its own: it is left out, as is a deal reversed.
             Dim result As New DataTable("BoCshEventTrn")
             For Each name As String In {"qEventTrxID", "qTrnCode", "qFundCode", "qStockCode", "qCPCode", "SettCurrency", "qBankAccNo", "CustodianCode", "Remarks", "ParcelID"}
                 result.Columns.Add(name, GetType(String))
@@ -177,15 +217,18 @@ Namespace Services
             result.Columns.Add("TranYTM", GetType(Double))
             result.Columns.Add("CshTrnAccruedValuation", GetType(Integer))
             result.Columns.Add("CustodianFeeFC", GetType(Double)).DefaultValue = 0.0
-            Return RowsWhere(result, Function(r) Matches(r, {"qFundCode", AllOr(szFundCode)}) AndAlso InRange(r, "TradeDate", Trad, Trad) AndAlso Not Matches(r, {"qTrnCode", "HS"}))
+            Return RowsWhere(result, Function(r) Matches(r, {"qFundCode", AllOr(szFundCode)}) AndAlso InRange(r, "TradeDate", Trad, Trad) AndAlso Not Matches(r, {"qTrnCode", "HS"}) AndAlso Not Reversed(r))
         End Function
 
         Public Function GetCashTrnListingByFundGrpTradeDate(ByVal StrFundGrp As String, ByVal Trade As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarCashService.GetCashTrnListingByFundGrpTradeDate
-            ' The cash transactions (product type CSH: the row's, else its security's) of the fund group's funds
-            ' (ALLFUNDS every fund) traded on the date.
+            ' The placements (the cash events Cash Deal Entry's saves keep) of the fund group's funds (ALLFUNDS every fund)
+            ' traded on the date, but those reversed (ReversalFlag 1, as CashService.BatchPlacementReversal marks them) and a
+            ' banker's acceptance's sale (HS, no placement of its own).
             Dim funds As HashSet(Of String) = If(Same(StrFundGrp, "ALLFUNDS"), Nothing, GroupFunds(StrFundGrp))
-            Dim productType = Function(r As DataRow) If(r.Table.Columns.Contains("qProductType") AndAlso Not IsDBNull(r("qProductType")), Text(r("qProductType")), Desc("qProductType", "aaAAASecuritySdf", "qStockCode", r("qStockCode")))
-            Return RowsWhere(New DsProGenBo.BoAAAPositionTrnDataTable, Function(r) (funds Is Nothing OrElse funds.Contains(If(Text(r("qFundCode")), "").Trim())) AndAlso InRange(r, "TradeDate", Trade, Trade) AndAlso Same(productType(r), "CSH"))
+            Dim result As New DsProGenBo.BoAAAPositionTrnDataTable With {.TableName = "BoCshEventTrn"}
+            RowsWhere(result, Function(r) (funds Is Nothing OrElse funds.Contains(If(Text(r("qFundCode")), "").Trim())) AndAlso InRange(r, "TradeDate", Trade, Trade) AndAlso Not Reversed(r) AndAlso Not Matches(r, {"qTrnCode", "HS"}))
+            result.TableName = "BoAAAPositionTrn"
+            Return result
         End Function
 
         Public Function GetCshFlowByIDDateFundNType(ByVal arg0 As String, ByVal TBDate As Date, ByVal KeyValue As String, ByVal arg3 As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCshFlowByIDDateFundNType
