@@ -64,10 +64,11 @@ Public Class ExportAndUploadScreensTests
         Assert.Contains("= admin)", sReport)
     End Sub
 
-    ' CASH > Working > Cash Projection Summary, Load: the pivot adds up each fund's cash flows per category
-    ' and settlement date, as running totals along the dates while Cumulative is ticked, day by day once
-    ' it is not. It projects the ringgit (local) flows from the business date on: FUND01's of January is
-    ' not listed, and the foreign currency choice lists none of them.
+    ' CASH > Working > Cash Projection Summary, Load: the pivot adds up each fund's cash flows (its cash deals
+    ' placed and maturing) per category, inflow or outflow, and settlement date, as running totals along the
+    ' dates while Cumulative is ticked, day by day once it is not. It projects the ringgit (local) flows from
+    ' the business date on (a deal placed before it brings only its maturity), and the foreign currency choice
+    ' the dollar deal's alone.
     <Fact>
     Public Sub CashProjectionSummaryAddsUpTheFlowsPerDateCumulativeOrNot()
         SignIn()
@@ -75,30 +76,30 @@ Public Class ExportAndUploadScreensTests
         Dim UC As New UCRCCashProjectionSummary
         Dim funds As String() = Nothing
         Dim cumulative As String() = Nothing
-        Dim redemption As String() = Nothing
+        Dim inflow As String() = Nothing
         Dim daily As String() = Nothing
         Dim foreign As String() = Nothing
         Tab(UC, "Cash Flow Projection",
             Sub()
                 Press(UC, "btnLoad")
                 funds = PivotFunds(UC)
-                cumulative = PivotCells(UC, "FUND04", "Placement", days)
-                redemption = PivotCells(UC, "FUND04", "Redemption", days)
+                cumulative = PivotCells(UC, "FUND02", "Outflow", days)
+                inflow = PivotCells(UC, "FUND02", "Inflow", days)
                 Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
-                daily = PivotCells(UC, "FUND04", "Placement", days)
+                daily = PivotCells(UC, "FUND02", "Outflow", days)
                 Find(Of DevExpress.XtraEditors.ComboBoxEdit)(UC, "cmdForeign").EditValue = UC.strCmdForeignItem1
                 Press(UC, "btnLoad")
-                foreign = PivotFunds(UC)
+                foreign = PivotCells(UC, "FUND02", "Outflow", days(1))
             End Sub)
-        Assert.Equal({"FUND02", "FUND04"}, funds)
-        Assert.Equal({"100", "75", "100"}, cumulative)
-        Assert.Equal({"", "-10", "-10"}, redemption)
-        Assert.Equal({"100", "-25", "25"}, daily)
-        Assert.Empty(foreign)
+        Assert.Contains("FUND02", funds)
+        Assert.Equal({"-100", "-140", "-140"}, cumulative)
+        Assert.Equal({"520", "520", "625"}, inflow)
+        Assert.Equal({"-100", "-40", ""}, daily)
+        Assert.Equal({"-900"}, foreign)
     End Sub
 
     ' CASH > Working > Cash Projection Summary, a cell double-clicked: refused while Cumulative is ticked;
-    ' once it is not, the drill-down lists that fund's flows settling on the cell's date.
+    ' once it is not, the drill-down lists that fund's flows falling on the cell's date: a deal placed, one maturing.
     <Fact>
     Public Sub CashProjectionSummaryDrillsDownToTheCellsFundAndDate()
         SignIn()
@@ -111,13 +112,13 @@ Public Class ExportAndUploadScreensTests
                 Press(UC, "btnLoad")
                 DoubleClickPivot(UC, "FUND02", days(0))
                 Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
-                daily = PivotCells(UC, "FUND02", "Placement", days(0), days(1))
+                daily = PivotCells(UC, "FUND02", "Outflow", days(0), days(1))
                 WhenShown(Of FormRCCashProjectionDrillDown)(Sub(f) drilled = CType(Find(Of GridControl)(f, "GridControl1").DataSource, DataTable))
                 DoubleClickPivot(UC, "FUND02", days(0))
             End Sub)
         Assert.Equal({"To show details, you must uncheck Cumalative Running Total."}, Messages.ToArray())
-        Assert.Equal({"380", "80"}, daily)
-        Assert.Equal({"CDT01 500", "CDT02 -120"}, drilled.Rows.Cast(Of DataRow).Select(Function(r) r("qTranID") & " " & CDec(r("AmountSC")).ToString("0")).OrderBy(Function(x) x).ToArray())
+        Assert.Equal({"-100", "-40"}, daily)
+        Assert.Equal({"J69P1 -100 Settlement", "J69P4 520 Maturity"}, drilled.Rows.Cast(Of DataRow).Select(Function(r) r("qTranID") & " " & CDec(r("AmountSC")).ToString("0") & " " & r("Type")).OrderBy(Function(x) x).ToArray())
     End Sub
 
     ' CASH > Working > Cash Projection Summary, To Excel: the pivot the screen shows is written to the
@@ -139,11 +140,11 @@ Public Class ExportAndUploadScreensTests
             Dim sheet = book.Worksheet(1)
             Dim header = sheet.Row(1).CellsUsed().Select(Function(c) c.GetString()).ToList()
             Assert.Equal({"Fund Name", "Fund Code", "Stock Currency", "Category"}, header.Take(4).ToArray())
-            Dim placement = sheet.RowsUsed().Single(Function(r) r.Cell(2).GetString() = "FUND04" AndAlso r.Cell(4).GetString() = "Placement")
+            Dim outflow = sheet.RowsUsed().Single(Function(r) r.Cell(2).GetString() = "FUND02" AndAlso r.Cell(4).GetString() = "Outflow")
             Dim lastDate As Integer = header.IndexOf(header.Last(Function(h) h.StartsWith(days(2)))) + 1
-            Assert.Equal(100.0, placement.Cell(lastDate - 2).GetDouble())
-            Assert.Equal(75.0, placement.Cell(lastDate - 1).GetDouble())
-            Assert.Equal(100.0, placement.Cell(lastDate).GetDouble())
+            Assert.Equal(-100.0, outflow.Cell(lastDate - 2).GetDouble())
+            Assert.Equal(-140.0, outflow.Cell(lastDate - 1).GetDouble())
+            Assert.Equal(-140.0, outflow.Cell(lastDate).GetDouble())
         End Using
         IO.File.Delete(path)
     End Sub
@@ -259,19 +260,25 @@ Public Class ExportAndUploadScreensTests
     Private Shared m_FlowDays As String()
 
     ''' <summary>
-    ''' The sample's projected flows of FUND02 and FUND04 settle on 2, 3 and 4 March 2026; the summary projects
-    ''' from the business date on, so they are moved (once a run) to the first three working days after it.
+    ''' FUND02's cash deals (as Cash Deal Entry keeps them) that the summary projects, stored once a run and dated from the
+    ''' business date, which follows the clock; on its first three working days after it: J69P1 places 100 ringgit on the
+    ''' first and matures on the third with 5 interest, J69P2 places 40 ringgit and J69P3 900 dollars on the second (both
+    ''' maturing after the summary's 30 working days), J69P4, placed before, matures on the first with 20 interest on 500.
     ''' Answers those days as the pivot heads them.
     ''' </summary>
     Private Shared Function FlowDays() As String()
         If m_FlowDays Is Nothing Then
             Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
-            Dim sample As Date() = {New Date(2026, 3, 2), New Date(2026, 3, 3), New Date(2026, 3, 4)}
-            For Each flow As DataRow In AppServer.Store.Table("sp_GenCashProjection").Select("qFundCode IN ('FUND02', 'FUND04')")
-                Dim n As Integer = Array.IndexOf(sample, CDate(AppServer.Store.ToType(flow("SetDate"), GetType(Date))))
-                If n >= 0 Then flow("SetDate") = AppServer.Store.Text(AppServer.Calendar.AddWorkDays(bizDate, n + 1))
-            Next
-            m_FlowDays = {1, 2, 3}.Select(Function(n) AppServer.Calendar.AddWorkDays(bizDate, n).ToString("yyyy-MM-dd")).ToArray()
+            Dim day = Function(n As Integer) AppServer.Calendar.AddWorkDays(bizDate, n)
+            Dim deal = Sub(id As String, currency As String, placed As Date, matures As Date, amount As Integer, interest As Integer)
+                           AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", id, "qTrnCode", "FP", "qFundCode", "FUND02", "qStockCode", "FDP*" & currency & "*B01", "qCPCode", "BRK01",
+                                                  "SettCurrency", currency, "TradeDate", placed, "MaturityDate", matures, "UnitFaceValue", amount, "Interest", interest)
+                       End Sub
+            deal("J69P1", "MYR", day(1), day(3), 100, 5)
+            deal("J69P2", "MYR", day(2), day(40), 40, 1)
+            deal("J69P3", "USD", day(2), day(40), 900, 9)
+            deal("J69P4", "MYR", day(-10), day(1), 500, 20)
+            m_FlowDays = {1, 2, 3}.Select(Function(n) day(n).ToString("dd-MMM-yyyy")).ToArray()
         End If
         Return m_FlowDays
     End Function

@@ -14,7 +14,7 @@ Public Class Jobs46DTests
         Dim maturities As List(Of String) = Nothing
         Dim uploaded As DataTable = AppServer.Store.Table("FoCshPositionTrn").Clone()
         Try
-            OpenTab(uc, "Non-Omnibus Placement", Sub()
+            WhileSamplePlacementsMatureToday(Sub() OpenTab(uc, "Non-Omnibus Placement", Sub()
                                                      uc.CmbCurrency.SetMyValue("MYR")
                                                      Press(uc, "btnLoadAll")
                                                      maturities = ListedIn(uc.grdCshTrn, "qEventTrxID")
@@ -28,7 +28,7 @@ Public Class Jobs46DTests
                                                      uc.GridView1.SetRowCellValue(row, "Rate", 3.25D)
                                                      uc.GridView1.SetRowCellValue(row, "Tenure", 30)
                                                      Press(uc, "btnUpload")
-                                                 End Sub)
+                                                 End Sub))
         Finally
             For Each row As DataRow In AppServer.Store.Table("FoCshPositionTrn").Select().Where(Function(r) Not before.Contains(Convert.ToString(r("qCshTrnID"))))
                 uploaded.ImportRow(row)

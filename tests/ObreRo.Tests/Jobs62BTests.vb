@@ -25,14 +25,14 @@ Public Class Jobs62BTests
         Dim uc As New UcRCBoCashPlacement()
         Dim ringgit As DataTable = Nothing, dollar As DataTable = Nothing
         Try
-            OpenTab(uc, "Non-Omnibus Placement", Sub()
+            WhileSamplePlacementsMatureToday(Sub() OpenTab(uc, "Non-Omnibus Placement", Sub()
                                                      uc.CmbCurrency.SetMyValue("MYR")
                                                      Press(uc, "btnLoadAll")
                                                      ringgit = CType(uc.grdCshTrn.DataSource, DataTable).Copy()
                                                      uc.CmbCurrency.SetMyValue("USD")
                                                      Press(uc, "btnLoadAll")
                                                      dollar = CType(uc.grdCshTrn.DataSource, DataTable).Copy()
-                                                 End Sub)
+                                                 End Sub))
         Finally
             AppServer.Store.Delete("FoCshProposeTrn", "qCshTrnID", today)
             AppServer.Store.Delete("FoCshProposeTrn", "qCshTrnID", later)
@@ -47,18 +47,18 @@ Public Class Jobs62BTests
     End Sub
 
     ' CASH > Cash Pool Fund, a component double-clicked: the drill-down lists that fund's flows in the pool's
-    ' currency settling on the business date, not those of the next day nor those in dollars.
+    ' currency falling on the business date (a cash deal placed that day), not those of the next day nor those in dollars.
     <Fact>
     Public Sub CashPoolFundDrillsDownToTheComponentsFlowsOfTheDay()
         SignIn()
         Dim ids As String() = {UniqueCode("J62F"), UniqueCode("J62F"), UniqueCode("J62F")}
-        Dim flow = Sub(id As String, currency As String, day As Date, category As String, sum As Integer)
-                       AppServer.Store.Insert("sp_GenCashProjection", "qTranID", id, "qFundCode", "FUND04", "FundName", "Asia Pacific Unit Trust Fund", "StockCurrency", currency,
-                                              "SetDate", day, "Category", category, "TotalSum", sum, "AmountSC", sum)
+        Dim deal = Sub(id As String, currency As String, day As Date, amount As Integer)
+                       AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", id, "qTrnCode", "FP", "qFundCode", "FUND04", "qStockCode", "FDP*" & currency & "*B01", "qCPCode", "BRK01",
+                                              "SettCurrency", currency, "TradeDate", day, "MaturityDate", day.AddDays(90), "UnitFaceValue", amount)
                    End Sub
-        flow(ids(0), "MYR", BizDate(), "Redemption", -700)
-        flow(ids(1), "MYR", AppServer.Calendar.AddWorkDays(BizDate(), 1), "Placement", 300)
-        flow(ids(2), "USD", BizDate(), "Placement", 900)
+        deal(ids(0), "MYR", BizDate(), 700)
+        deal(ids(1), "MYR", AppServer.Calendar.AddWorkDays(BizDate(), 1), 300)
+        deal(ids(2), "USD", BizDate(), 900)
         Dim uc As New UcRCCashPoolFund
         Dim drilled As DataTable = Nothing
         Try
@@ -71,10 +71,13 @@ Public Class Jobs62BTests
                                           End Sub)
         Finally
             For Each id As String In ids
-                AppServer.Store.Delete("sp_GenCashProjection", "qTranID", id)
+                AppServer.Store.Delete("BoCshEventTrn", "qEventTrxID", id)
             Next
         End Try
-        Assert.Equal({"FUND04 Redemption -700"}, drilled.Rows.Cast(Of DataRow).Select(Function(r) r("qFundCode") & " " & r("Category") & " " & r("TotalSum")).ToArray())
+        Dim flows As String() = drilled.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r("qFundCode"), r("Category"), r("TotalSum"))).ToArray()
+        Assert.Contains("FUND04 Outflow -700", flows)
+        Assert.DoesNotContain("FUND04 Outflow -300", flows)
+        Assert.DoesNotContain("FUND04 Outflow -900", flows)
     End Sub
 
     ' CASH > Cash Flow Details: with unsettled flows shown, a fund's are those of the unsettled leg (-2) in
@@ -118,24 +121,24 @@ Public Class Jobs62BTests
         Assert.Equal(others, othersLeft)
     End Sub
 
-    ' PORTFOLIO > Cash > Placement Batch Process, Reversal: Load lists the cash transactions of the fund
-    ' group's funds traded on the date (its yield as a percentage), not another group's, another day's nor
-    ' an equity trade; with no group chosen (all funds) the other group's too.
+    ' PORTFOLIO > Cash > Placement Batch Process, Reversal: Load lists the placements (cash events, as Cash Deal
+    ' Entry keeps them) of the fund group's funds traded on the date (its yield as a percentage), not another
+    ' group's nor another day's; with no group chosen (all funds) the other group's too. The group's placement
+    ' ticked and reversed (not back-dated) is marked reversed on the business date and leaves the list.
     <Fact>
-    Public Sub PlacementReversalListsTheGroupsCashTradesOfTheDate()
+    Public Sub PlacementReversalListsTheGroupsPlacementsOfTheDateAndReversesThem()
         SignIn()
         Dim day As New Date(2031, 7, 15)
-        Dim ids As String() = Enumerable.Range(0, 4).Select(Function(i) UniqueCode("J62R")).ToArray()
-        Dim trade = Sub(id As String, fund As String, stock As String, productType As String, traded As Date)
-                        AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", id, "qFundCode", fund, "qStockCode", stock, "qProductType", productType, "qCPCode", "CPP5",
-                                               "TradeDate", traded, "MaturityDate", traded.AddDays(30), "TranYTM", 0.035, "UnitFaceValue", 100000)
-                    End Sub
-        trade(ids(0), "FUND01", "FDP*MYR*CPP5", "CSH", day)
-        trade(ids(1), "FUND03", "FDP*MYR*CPP5", "CSH", day)
-        trade(ids(2), "FUND02", "FDP*MYR*CPP5", "CSH", day.AddDays(1))
-        trade(ids(3), "FUND01", "1155", "EQT", day)
+        Dim ids As String() = Enumerable.Range(0, 3).Select(Function(i) UniqueCode("J62R")).ToArray()
+        Dim placement = Sub(id As String, fund As String, traded As Date)
+                            AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", id, "qTrnCode", "FP", "qFundCode", fund, "qStockCode", "FDP*MYR*CPP5", "qCPCode", "CPP5",
+                                                   "SettCurrency", "MYR", "TradeDate", traded, "MaturityDate", traded.AddDays(30), "TranYTM", 0.035, "UnitFaceValue", 100000)
+                        End Sub
+        placement(ids(0), "FUND01", day)
+        placement(ids(1), "FUND03", day)
+        placement(ids(2), "FUND02", day.AddDays(1))
         Dim uc As New UCRPPlacementBatchUpload
-        Dim ofGroup As DataTable = Nothing, ofAll As List(Of String) = Nothing
+        Dim ofGroup As DataTable = Nothing, ofAll As List(Of String) = Nothing, reversal As String() = Nothing
         Try
             OpenTab(uc, "Placement Batch Process", Sub()
                                                        Find(Of DevExpress.XtraEditors.RadioGroup)(uc, "rgType").SelectedIndex = 2
@@ -146,16 +149,26 @@ Public Class Jobs62BTests
                                                        uc.cmbRevFundGrpCode.SetMyValue("")
                                                        Press(uc, "btnRevLoad")
                                                        ofAll = ListedIn(uc.gcCshTrn, "qEventTrxID")
+                                                       uc.cmbRevFundGrpCode.SetMyValue("GRP01")
+                                                       Press(uc, "btnRevLoad")
+                                                       ViewOf(uc, "gcCshTrn").SetRowCellValue(0, "Select", True)
+                                                       Answers.Enqueue(DialogResult.Yes)
+                                                       Press(uc, "btnUpload")
                                                    End Sub)
+            reversal = ids.Select(Function(id) AppServer.Store.Table("BoCshEventTrn").Select().Single(Function(r) AppServer.Store.Same(r("qEventTrxID"), id))) _
+                          .Select(Function(r) Convert.ToString(r("ReversalFlag")) & " " & If(IsDBNull(r("RevDate")), "", CDate(AppServer.Store.ToType(r("RevDate"), GetType(Date))).ToString("yyyy-MM-dd"))).ToArray()
         Finally
             For Each id As String In ids
-                AppServer.Store.Delete("BoAAAPositionTrn", "qEventTrxID", id)
+                AppServer.Store.Delete("BoCshEventTrn", "qEventTrxID", id)
             Next
         End Try
         Dim listed As DataRow = ofGroup.Rows.Cast(Of DataRow).Single()
         Assert.Equal(ids(0), CStr(listed("qEventTrxID")))
         Assert.Equal(3.5D, CDec(listed("TranYTM")))
         Assert.Equal({ids(0), ids(1)}.OrderBy(Function(i) i).ToArray(), ofAll.OrderBy(Function(i) i).ToArray())
+        Assert.Equal({"1 " & BizDate().ToString("yyyy-MM-dd"), " ", " "}, reversal)
+        Assert.Contains("No Data found.", Messages)
+        Assert.Contains("Reversal Done." & vbNewLine & "Please kindly roll Trial Balance and NAV if needed.", Messages)
     End Sub
 
     ' CASH > Money Market Report Printing, Print with Auto Print by Print Page Flag: the cash flow is

@@ -256,7 +256,7 @@ Public Class PricingAndCashServiceScreensTests
         Dim uc As New UcRCBoCashPlacement()
         Dim maturing As List(Of String) = Nothing
         Dim reloaded As DataTable = Nothing
-        OpenTab(uc, "Non-Omnibus Placement", Sub()
+        WhileSamplePlacementsMatureToday(Sub() OpenTab(uc, "Non-Omnibus Placement", Sub()
                                                  uc.CmbCurrency.SetMyValue("MYR")
                                                  Press(uc, "btnLoadAll")
                                                  maturing = ListedIn(uc.grdCshTrn, "qEventTrxID")
@@ -268,7 +268,7 @@ Public Class PricingAndCashServiceScreensTests
                                                  Press(uc, "btnSettlement")
                                                  Press(uc, "btnLoadAll")
                                                  reloaded = CType(uc.grdCshTrn.DataSource, DataTable)
-                                             End Sub)
+                                             End Sub))
         Assert.Contains("PLSNO01", maturing)
         Assert.Contains("PLSNO02", maturing)
         Assert.DoesNotContain("PLSNO03", maturing)

@@ -457,32 +457,43 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
     End Sub
 
-    ' CASH > Cash Projection Listing: Load Cash Flow lists the cash flows settling on the date chosen, of every
-    ' fund when the fund is left blank, and only the chosen fund's otherwise.
+    ' CASH > Cash Projection Listing: Load Cash Flow lists the cash flows falling on the date chosen, of every
+    ' fund when the fund is left blank, and only the chosen fund's otherwise: the fund's cash deals (as Cash
+    ' Deal Entry keeps them) placed or maturing that day, with their transaction code, type and amount in the
+    ' fund's currency (a dollar deal of a ringgit fund at the fund currency's rate to the dollar, 0.8).
     <Fact>
     Public Sub CashProjectionListingListsAllFundsOrTheChosenOne()
         SignIn()
+        Dim ids As String() = {"J69L" & Guid.NewGuid().ToString("N").Substring(0, 6), "J69L" & Guid.NewGuid().ToString("N").Substring(0, 6)}
+        AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", ids(0), "qTrnCode", "FP", "qFundCode", "FUND01", "qStockCode", "FDP*MYR*CPP5", "qCPCode", "CPP5", "SettCurrency", "MYR",
+                               "TradeDate", New Date(2031, 3, 3), "MaturityDate", New Date(2031, 4, 3), "UnitFaceValue", 1000, "Interest", 10)
+        AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", ids(1), "qTrnCode", "FP", "qFundCode", "FUND02", "qStockCode", "FDP*USD*B01", "qCPCode", "BRK01", "SettCurrency", "USD",
+                               "TradeDate", New Date(2031, 2, 4), "MaturityDate", New Date(2031, 3, 4), "UnitFaceValue", 800, "Interest", 4)
         Dim UC As New UCRCCashFlowProjection
-        OpenTab(UC, "Cash Projection Listing",
-                Sub()
-                    Dim view As GridView = ViewOf(UC, "grdTrn")
-                    Dim fund As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode")
-                    Dim settleDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtSettleDate")
-                    fund.SetMyValue("")
-                    settleDate.DateTime = New Date(2026, 1, 2)
-                    Press(UC, "btnLoadAll")
-                    ' All funds, settling on the date chosen: FUND02's flow of the 3rd is not listed.
-                    Dim funds As List(Of String) = ShownIn(view, "qFundCode")
-                    Assert.Contains("FUND01", funds)
-                    Assert.DoesNotContain("FUND02", funds)
-
-                    fund.SetMyValue("FUND02")
-                    settleDate.DateTime = New Date(2026, 1, 3)
-                    Press(UC, "btnLoadAll")
-                    Assert.NotEqual(0, view.RowCount)
-                    Assert.Equal({"FUND02"}, ShownIn(view, "qFundCode").Distinct().ToArray())
-                    Assert.Contains("CSH02", ShownIn(view, "qCshID"))
-                End Sub)
+        Dim ofAll As String() = Nothing, ofFund As String() = Nothing
+        Try
+            OpenTab(UC, "Cash Projection Listing",
+                    Sub()
+                        Dim view As GridView = ViewOf(UC, "grdTrn")
+                        Dim fund As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode")
+                        Dim settleDate As DevExpress.XtraEditors.DateEdit = Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtSettleDate")
+                        Dim shown = Function() Enumerable.Range(0, view.RowCount).Select(Function(i) String.Join(" ", {"qFundCode", "qTranID", "qTrnCode", "Type", "StockCurrency"}.Select(Function(f) view.GetRowCellValue(i, f))) & " " & CDec(view.GetRowCellValue(i, "AmountFC")).ToString("0.00")).ToArray()
+                        fund.SetMyValue("")
+                        settleDate.DateTime = New Date(2031, 3, 3)
+                        Press(UC, "btnLoadAll")
+                        ofAll = shown()
+                        fund.SetMyValue("FUND02")
+                        settleDate.DateTime = New Date(2031, 3, 4)
+                        Press(UC, "btnLoadAll")
+                        ofFund = shown()
+                    End Sub)
+        Finally
+            For Each id As String In ids
+                AppServer.Store.Delete("BoCshEventTrn", "qEventTrxID", id)
+            Next
+        End Try
+        Assert.Equal({"FUND01 " & ids(0) & " FP Settlement MYR -1000.00"}, ofAll)
+        Assert.Equal({"FUND02 " & ids(1) & " FP Maturity USD 1005.00"}, ofFund)
         Assert.Empty(Messages)
     End Sub
 

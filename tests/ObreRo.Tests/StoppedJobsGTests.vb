@@ -3,20 +3,27 @@ Imports ObreRo
 ''' <summary>Lists that stayed empty or unfiltered on good input, through their screens.</summary>
 Public Class StoppedJobsGTests
 
-    ' CASH > Non-Omnibus Placement, Load Maturity: the currency's maturing placements are listed, of
-    ' every financial institution; with one chosen (its text selected, as picking it leaves it), only
-    ' that institution's.
+    ' CASH > Non-Omnibus Placement, Load Maturity: the currency's placements maturing on the business date
+    ' are listed, of every financial institution, not one maturing the next working day nor one that
+    ' matured on the working day before; with an institution chosen (its text selected, as picking it
+    ' leaves it), only that institution's.
     <Fact>
-    Public Sub NonOmnibusPlacementListsTheMaturitiesOfTheInstitutionChosen()
+    Public Sub NonOmnibusPlacementListsTheMaturitiesOfTheDayAndOfTheInstitutionChosen()
         SignIn()
-        Dim other As String = "PLG" & Guid.NewGuid().ToString("N").Substring(0, 6)
-        AppServer.Store.Insert("BoCshPositionMstHst", "qEventTrxID", other, "qMasterID", other & "M", "qFundCode", "FUND01", "qCurrencyCode", "MYR", "qCPCode", "BRK01", "qBankAccNo", "BANKAC01",
-                               "qStockCode", "FDP*MYR*CPP5", "qIssuerGrpCode", "ISSUER01", "TradeDate", New Date(2026, 11, 19), "MaturityDate", New Date(2026, 11, 20), "UnitFaceValue", "5000",
-                               "TranIncome", "5", "TranYTM", "0.0365", "SettFlag", "0", "CshTrnAccruedValuation", "0", "BufferAbsolute", "0", "BufferPercentage", "0")
+        Dim ids As String() = Enumerable.Range(0, 3).Select(Function(i) "PLG" & Guid.NewGuid().ToString("N").Substring(0, 6)).ToArray()
+        Dim other As String = ids(0), later As String = ids(1), matured As String = ids(2)
+        Dim placement = Sub(id As String, institution As String, matures As Date)
+                            AppServer.Store.Insert("BoCshPositionMstHst", "qEventTrxID", id, "qMasterID", id & "M", "qFundCode", "FUND01", "qCurrencyCode", "MYR", "qCPCode", institution, "qBankAccNo", "BANKAC01",
+                                                   "qStockCode", "FDP*MYR*CPP5", "qIssuerGrpCode", "ISSUER01", "TradeDate", matures.AddDays(-1), "MaturityDate", matures, "UnitFaceValue", "5000",
+                                                   "TranIncome", "5", "TranYTM", "0.0365", "SettFlag", "0", "CshTrnAccruedValuation", "0", "BufferAbsolute", "0", "BufferPercentage", "0")
+                        End Sub
+        placement(other, "BRK01", AppServer.Calendar.BizDate(0, 0))
+        placement(later, "CPP5", AppServer.Calendar.BizDate(0, 1))
+        placement(matured, "CPP5", AppServer.Calendar.BizDate(0, -1))
         Dim uc As New UcRCBoCashPlacement()
         Dim all As List(Of String) = Nothing, ofInstitution As List(Of String) = Nothing
         Try
-            OpenTab(uc, "Non-Omnibus Placement", Sub()
+            WhileSamplePlacementsMatureToday(Sub() OpenTab(uc, "Non-Omnibus Placement", Sub()
                                                      uc.CmbCurrency.SetMyValue("MYR")
                                                      Press(uc, "btnLoadAll")
                                                      all = ListedIn(uc.grdCshTrn, "qEventTrxID")
@@ -25,12 +32,16 @@ Public Class StoppedJobsGTests
                                                      uc.CmbFI.SelectAll()
                                                      Press(uc, "btnLoadAll")
                                                      ofInstitution = ListedIn(uc.grdCshTrn, "qEventTrxID")
-                                                 End Sub)
+                                                 End Sub))
         Finally
-            AppServer.Store.Delete("BoCshPositionMstHst", "qEventTrxID", other)
+            For Each id As String In ids
+                AppServer.Store.Delete("BoCshPositionMstHst", "qEventTrxID", id)
+            Next
         End Try
         Assert.Contains("PLSNO01", all)
         Assert.Contains(other, all)
+        Assert.DoesNotContain(later, all)
+        Assert.DoesNotContain(matured, all)
         Assert.Contains("PLSNO01", ofInstitution)
         Assert.DoesNotContain(other, ofInstitution)
     End Sub

@@ -314,4 +314,23 @@ Public Module UiDriver
         combo.ClosePopup()
         combo.EditValue = value
     End Sub
+
+    ''' <summary>
+    ''' Runs the step while the sample placements PLSNOM01-03 (BoCshPositionMstHst) mature on the business date, which
+    ''' follows the clock, as Non-Omnibus Placement's Load Maturity offers those maturing that day; their maturity is put back after.
+    ''' </summary>
+    Public Sub WhileSamplePlacementsMatureToday(ByVal stepWhile As Action)
+        Dim placements As DataRow() = AppServer.Store.Table("BoCshPositionMstHst").Select("qMasterID IN ('PLSNOM01', 'PLSNOM02', 'PLSNOM03')")
+        Dim sample As Object() = placements.Select(Function(r) r("MaturityDate")).ToArray()
+        Try
+            For Each placement As DataRow In placements
+                placement("MaturityDate") = AppServer.Store.Text(AppServer.Calendar.BizDate(0, 0))
+            Next
+            stepWhile()
+        Finally
+            For i As Integer = 0 To placements.Length - 1
+                placements(i)("MaturityDate") = sample(i)
+            Next
+        End Try
+    End Sub
 End Module
