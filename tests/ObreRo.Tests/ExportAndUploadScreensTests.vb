@@ -67,14 +67,15 @@ Public Class ExportAndUploadScreensTests
     ' CASH > Working > Cash Projection Summary, Load: the pivot adds up each fund's cash flows (its cash deals
     ' placed and maturing) per category, inflow or outflow, and settlement date, as running totals along the
     ' dates while Cumulative is ticked, day by day once it is not. It projects the ringgit (local) flows from
-    ' the business date on (a deal placed before it brings only its maturity), and the foreign currency choice
-    ' the dollar deal's alone.
+    ' the business date on (a deal placed before it brings only its maturity), its dates in date order, and the
+    ' foreign currency choice the dollar deal's alone.
     <Fact>
     Public Sub CashProjectionSummaryAddsUpTheFlowsPerDateCumulativeOrNot()
         SignIn()
         Dim days As String() = FlowDays()
         Dim UC As New UCRCCashProjectionSummary
         Dim funds As String() = Nothing
+        Dim dates As Date() = Nothing
         Dim cumulative As String() = Nothing
         Dim inflow As String() = Nothing
         Dim daily As String() = Nothing
@@ -83,6 +84,7 @@ Public Class ExportAndUploadScreensTests
             Sub()
                 Press(UC, "btnLoad")
                 funds = PivotFunds(UC)
+                dates = PivotDates(UC)
                 cumulative = PivotCells(UC, "FUND02", "Outflow", days)
                 inflow = PivotCells(UC, "FUND02", "Inflow", days)
                 Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
@@ -92,6 +94,7 @@ Public Class ExportAndUploadScreensTests
                 foreign = PivotCells(UC, "FUND02", "Outflow", days(1))
             End Sub)
         Assert.Contains("FUND02", funds)
+        Assert.Equal(dates.OrderBy(Function(d) d).ToArray(), dates)
         Assert.Equal({"-100", "-140", "-140"}, cumulative)
         Assert.Equal({"520", "520", "625"}, inflow)
         Assert.Equal({"-100", "-40", ""}, daily)
@@ -257,13 +260,22 @@ Public Class ExportAndUploadScreensTests
         Return shown.Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r("Fund Code"))).Distinct().OrderBy(Function(f) f).ToArray()
     End Function
 
+    ''' <summary>The settlement dates the pivot heads its columns with, in the order shown.</summary>
+    Private Shared Function PivotDates(ByVal root As Control) As Date()
+        Dim shown As DataTable = CType(Find(Of DevExpress.XtraPivotGrid.PivotGridControl)(root, "PivotGridControl1").Controls.OfType(Of DataGridView)().First().DataSource, DataTable)
+        Dim day As Date
+        Return shown.Columns.Cast(Of DataColumn).Where(Function(c) Date.TryParseExact(c.ColumnName.Split(" "c)(0), "dd-MMM-yyyy", Nothing, Globalization.DateTimeStyles.None, day)) _
+                                                .Select(Function(c) Date.ParseExact(c.ColumnName.Split(" "c)(0), "dd-MMM-yyyy", Nothing)).ToArray()
+    End Function
+
     Private Shared m_FlowDays As String()
 
     ''' <summary>
     ''' FUND02's cash deals (as Cash Deal Entry keeps them) that the summary projects, stored once a run and dated from the
     ''' business date, which follows the clock; on its first three working days after it: J69P1 places 100 ringgit on the
-    ''' first and matures on the third with 5 interest, J69P2 places 40 ringgit and J69P3 900 dollars on the second (both
-    ''' maturing after the summary's 30 working days), J69P4, placed before, matures on the first with 20 interest on 500.
+    ''' first and matures on the third with 5 interest, J69P2 places 40 ringgit on the second, maturing in the next month
+    ''' (25 working days on), J69P3 900 dollars on the second, maturing after the summary's 30 working days, and J69P4,
+    ''' placed before, matures on the first with 20 interest on 500.
     ''' Answers those days as the pivot heads them.
     ''' </summary>
     Private Shared Function FlowDays() As String()
@@ -275,7 +287,7 @@ Public Class ExportAndUploadScreensTests
                                                   "SettCurrency", currency, "TradeDate", placed, "MaturityDate", matures, "UnitFaceValue", amount, "Interest", interest)
                        End Sub
             deal("J69P1", "MYR", day(1), day(3), 100, 5)
-            deal("J69P2", "MYR", day(2), day(40), 40, 1)
+            deal("J69P2", "MYR", day(2), day(25), 40, 1)
             deal("J69P3", "USD", day(2), day(40), 900, 9)
             deal("J69P4", "MYR", day(-10), day(1), 500, 20)
             m_FlowDays = {1, 2, 3}.Select(Function(n) day(n).ToString("dd-MMM-yyyy")).ToArray()

@@ -12,6 +12,18 @@ Namespace DevExpress.XtraPivotGrid
             Return pivot.Fields.Cast(Of PivotGridField)().Where(Function(f) f.Visible AndAlso f.Area = area).OrderBy(Function(f) f.AreaIndex).ToList()
         End Function
 
+        ''' <summary>Orders the rows' and columns' field values as the pivot shows them: by value (dates by date, numbers by number), text by its characters.</summary>
+        Private Shared ReadOnly ValueOrder As IComparer(Of Object()) = Comparer(Of Object()).Create(
+            Function(a, b)
+                For i As Integer = 0 To Math.Min(a.Length, b.Length) - 1
+                    Dim x As Object = a(i), y As Object = b(i)
+                    Dim c As Integer = If(x IsNot Nothing AndAlso y IsNot Nothing AndAlso x.GetType() Is y.GetType() AndAlso TypeOf x Is IComparable AndAlso Not TypeOf x Is String,
+                                          DirectCast(x, IComparable).CompareTo(y), String.CompareOrdinal(Convert.ToString(x), Convert.ToString(y)))
+                    If c <> 0 Then Return c
+                Next
+                Return a.Length.CompareTo(b.Length)
+            End Function)
+
         Private Shared Function Key(values As IEnumerable(Of Object)) As String
             Return String.Join(ChrW(1), values.Select(Function(v) Convert.ToString(v)))
         End Function
@@ -73,7 +85,7 @@ Namespace DevExpress.XtraPivotGrid
             For Each f As PivotGridField In rowFields
                 result.Columns.Add(If(f.Caption, f.FieldName), GetType(Object))
             Next
-            Dim colKeys As List(Of String) = colMap.Keys.ToList()
+            Dim colKeys As List(Of String) = colMap.OrderBy(Function(p) p.Value, ValueOrder).Select(Function(p) p.Key).ToList()
             Dim showColTotal As Boolean = colFields.Count > 0 AndAlso pivot.OptionsView.ShowColumnGrandTotals
             If showColTotal Then colKeys.Add(ChrW(3))
             For Each ck As String In colKeys
@@ -119,7 +131,7 @@ Namespace DevExpress.XtraPivotGrid
                              result.Rows.Add(dr)
                              rowKeys.Add(If(rv, New Object(rowFields.Count - 1) {}))
                          End Sub
-            For Each kv In rowMap
+            For Each kv In rowMap.OrderBy(Function(p) p.Value, ValueOrder)
                 addRow(kv.Key, kv.Value)
             Next
             If rowFields.Count > 0 AndAlso pivot.OptionsView.ShowRowGrandTotals Then addRow(ChrW(3), Nothing)
