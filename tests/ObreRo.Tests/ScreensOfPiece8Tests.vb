@@ -613,20 +613,41 @@ Public Class ScreensOfPiece8Tests
         Assert.Equal(-100.46D, Convert.ToDecimal(legs(1)("TranUnit")))
         Assert.Equal(Convert.ToString(legs(0)("qUTFGroupID")), Convert.ToString(legs(1)("qUTFGroupID")))
 
-        ' Its Cancel cancels the two legs of the switch chosen and no other UTF trade.
+        ' The switch is listed with its status; its Edit loads it whole, and Update rewrites its two legs;
+        ' its Cancel cancels those two legs and no other UTF trade, and the switch is listed cancelled.
         Dim others = Function() StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) <> fund).Select(Function(r) Convert.ToString(r("qUTFTrnID")) & "/" & Convert.ToString(r("Uploaded"))).ToArray()
         Dim before As String() = others()
-        Dim ucCancel As New UcUTFFundSwitch
-        Tab(ucCancel, "Fund Switch Screen", Sub()
-                                                Dim view = ViewOf(ucCancel, "GridControlFundSwitch")
-                                                Dim rows = CType(view.GridControl.DataSource, DataTable)
-                                                view.FocusedRowHandle = view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qFundCode = '" & fund & "' AND qTrnCode = 'UO'")(0)))
-                                                Dim buttons = CType(view.Columns("Edit").ColumnEdit, Repository.RepositoryItemButtonEdit)
-                                                Answers.Enqueue(DialogResult.OK)
-                                                GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(buttons, New Object() {buttons, New Controls.ButtonPressedEventArgs(buttons.Buttons(1))})
-                                            End Sub)
+        Dim statuses = Function(view As Views.Grid.GridView) CType(view.GridControl.DataSource, DataTable).Select("qFundCode = '" & fund & "'").Select(Function(r) Convert.ToString(r("StatusDesc"))).ToArray()
+        Dim clickRowButton = Sub(view As Views.Grid.GridView, index As Integer)
+                                 Dim rows = CType(view.GridControl.DataSource, DataTable)
+                                 view.FocusedRowHandle = view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qFundCode = '" & fund & "' AND qTrnCode = 'UO'")(0)))
+                                 Dim buttons = CType(view.Columns("Edit").ColumnEdit, Repository.RepositoryItemButtonEdit)
+                                 GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(buttons, New Object() {buttons, New Controls.ButtonPressedEventArgs(buttons.Buttons(index))})
+                             End Sub
+        Dim listedBefore As String() = Nothing, loaded As Object() = Nothing, loadMessages As String() = Nothing, listedAfter As String() = Nothing
+        Dim ucEdit As New UcUTFFundSwitch
+        Tab(ucEdit, "Fund Switch Screen", Sub()
+                                              Dim view = ViewOf(ucEdit, "GridControlFundSwitch")
+                                              listedBefore = statuses(view)
+                                              Messages.Clear()
+                                              clickRowButton(view, 0)
+                                              loadMessages = Messages.ToArray()
+                                              loaded = {Calc(ucEdit, "CalcEditUnitFrom").Value, Calc(ucEdit, "CalcEditUnitTo").Value, Find(Of Control)(ucEdit, "btnSave").Text}
+                                              Calc(ucEdit, "CalcEditUnitFrom").Value = 60D
+                                              Answers.Enqueue(DialogResult.OK)
+                                              Press(ucEdit, "btnSave")
+                                              Answers.Enqueue(DialogResult.OK)
+                                              clickRowButton(view, 1)
+                                              listedAfter = statuses(view)
+                                          End Sub)
+        Assert.Equal({"Pending", "Pending"}, listedBefore)
+        Assert.Empty(loadMessages)
+        Assert.Equal({100.46D, 80D, "Update"}, loaded)
+        legs = StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) = fund).OrderBy(Function(r) Convert.ToString(r("qTrnCode"))).ToArray()
+        Assert.Equal({-60D, 80D}, {Convert.ToDecimal(legs(1)("TranUnit")), Convert.ToDecimal(legs(0)("TranUnit"))})
         Assert.Contains("Cancel Done", Messages)
-        Assert.All(StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) = fund), Sub(r) Assert.Equal("C", Convert.ToString(r("Uploaded"))))
+        Assert.All(legs, Sub(r) Assert.Equal("C", Convert.ToString(r("Uploaded"))))
+        Assert.Equal({"Cancelled", "Cancelled"}, listedAfter)
         Assert.Equal(before, others())
     End Sub
 

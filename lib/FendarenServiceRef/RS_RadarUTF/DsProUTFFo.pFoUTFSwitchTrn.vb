@@ -6,7 +6,7 @@ Namespace RS_RadarUTF
             Inherits FendarenDataTable(Of pFoUTFSwitchTrnRow)
 
             Public Sub New()
-                MyBase.New("pFoUTFSwitchTrn", "qUTFOrderID", GetType(String), "qUTFTrnID", GetType(String), "Edit", GetType(String), "FullRedemption", GetType(String), "NetProceed", GetType(Decimal), "SettleDate", GetType(DateTime), "StatusDesc", GetType(String), "SwitchFee", GetType(Decimal), "TradeDate", GetType(DateTime), "TranUnit", GetType(Decimal), "UpfrontCharge", GetType(Decimal), "Uploaded", GetType(String), "ValueDate", GetType(DateTime), "qAgentCode", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "qUTFGroupID", GetType(String))
+                MyBase.New("pFoUTFSwitchTrn", "qUTFOrderID", GetType(String), "qUTFTrnID", GetType(String), "Edit", GetType(String), "FullRedemption", GetType(String), "GrossProceed", GetType(Decimal), "NetProceed", GetType(Decimal), "SettleDate", GetType(DateTime), "StatusDesc", GetType(String), "SwitchFee", GetType(Decimal), "TradeDate", GetType(DateTime), "TranUnit", GetType(Decimal), "UpfrontCharge", GetType(Decimal), "UpfrontRate", GetType(Decimal), "Uploaded", GetType(String), "ValueDate", GetType(DateTime), "qAgentCode", GetType(String), "qFundCode", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "qUTFGroupID", GetType(String))
                 SetPrimaryKey("qUTFTrnID", "qUTFOrderID")
             End Sub
 

@@ -235,13 +235,23 @@ Namespace Services
         End Function
 
         Public Function GetFOUTFSwitchTrnByUser() As DsProUTFFo.pFoUTFSwitchTrnDataTable Implements IRadarUTFService.GetFOUTFSwitchTrnByUser
-            ' The switch legs: switch out and switch in transactions joined by their group ID.
+            ' The switch legs: switch out and switch in transactions joined by their group ID, each with
+            ' the text of its status (Uploaded).
             Dim result As New DsProUTFFo.pFoUTFSwitchTrnDataTable
             result.TableName = "FoUTFPositionTrn"
             RowsWhere(result, Function(r) r.Table.Columns.Contains("qUTFGroupID") AndAlso Not IsDBNull(r("qUTFGroupID")) AndAlso (Convert.ToString(r("qTrnCode")) = "UO" OrElse Convert.ToString(r("qTrnCode")) = "UI"))
             result.TableName = "pFoUTFSwitchTrn"
+            For Each leg As DataRow In result.Rows
+                Dim status As String = Nothing
+                If StatusTexts.TryGetValue(If(Text(leg("Uploaded")), "").Trim(), status) Then leg("StatusDesc") = status
+            Next
+            result.AcceptChanges()
             Return result
         End Function
+
+        ''' <summary>The texts of a UTF transaction's status codes (its Uploaded column), as the program's UTF order listing names them.</summary>
+        Private Shared ReadOnly StatusTexts As New Dictionary(Of String, String) From {{"N", "Pending"}, {"U", "Processed"}, {"A", "Approved"}, {"X", "Rejected"}, {"C", "Cancelled"},
+            {"AB", "Breached - Pending Approval"}, {"AA", "Breached - Approved"}, {"AX", "Breached - Rejected"}, {"F", "Matched"}, {"T", "Processed"}}
 
         Public Function GetFOUTFTrnByBreachID(ByVal BreachID As String) As DsProUTFFo.FoUTFPositionTrnDataTable Implements IRadarUTFService.GetFOUTFTrnByBreachID
             Return Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qBreachID", BreachID)
@@ -694,11 +704,14 @@ Namespace Services
 
         Public Sub SaveUTFSwitchTrn(ByVal DTFundSwitch As DataTable) Implements IRadarUTFService.SaveUTFSwitchTrn
             ' The switch's out and in legs are kept as UTF position transactions, which GetFOUTFSwitchTrnByUser lists.
+            ' A new leg has no order ID until UTF Order Grouping gives it one; a leg sent again (the switch
+            ' edited) takes the place of its stored row and keeps its order ID, as UTF Entry's edits do.
             DTFundSwitch.TableName = "FoUTFPositionTrn"
-            ' Each leg is its own order: the order ID is the leg's transaction ID.
             If Not DTFundSwitch.Columns.Contains("qUTFOrderID") Then DTFundSwitch.Columns.Add("qUTFOrderID", GetType(String))
             For Each leg As DataRow In DTFundSwitch.Rows
-                If leg.RowState <> DataRowState.Deleted AndAlso IsDBNull(leg("qUTFOrderID")) Then leg("qUTFOrderID") = leg("qUTFTrnID")
+                If leg.RowState = DataRowState.Deleted OrElse Not IsDBNull(leg("qUTFOrderID")) Then Continue For
+                leg("qUTFOrderID") = Desc("qUTFOrderID", "FoUTFPositionTrn", "qUTFTrnID", leg("qUTFTrnID"))
+                Delete("FoUTFPositionTrn", "qUTFTrnID", leg("qUTFTrnID"))
             Next
             Save(DTFundSwitch)
         End Sub
