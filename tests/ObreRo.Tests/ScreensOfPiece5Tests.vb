@@ -115,30 +115,40 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
         Assert.Equal({MainMdl.MYLanguage.Str_Done, MainMdl.MYLanguage.Str_Done}, Messages.ToArray())
     End Sub
-    ' SBL > Lending | Borrowing Transaction: Search lists the outstanding SBL parcels of every fund and
-    ' security, ZO shown as lent and ZI as borrowed, not the other transactions that carry a parcel ID
+    ' SBL > Lending | Borrowing Transaction: Search lists the SBL parcels of every fund and security
+    ' outstanding on the business date (FUND04's open lending SBLP10-01 among them, not a parcel matured
+    ' by then), ZO shown as lent and ZI as borrowed, not the other transactions that carry a parcel ID
     ' (FX deals); with the fund left blank Search lists nothing new.
     <Fact>
     Public Sub SblTransactionListShowsLendingAndBorrowingOnSearch()
         SignIn()
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0004", "qFundCode", "FUND02", "qStockCode", "5347", "qTrnCode", "ZO", "TradeDate", bizDate.AddMonths(-3), "MaturityDate", bizDate)
         Dim UC As New UcRSBLTransactionList
-        OpenTab(UC, "Lending | Borrowing Transaction",
-                Sub()
-                    Press(UC, "BtnSearch")
-                    Dim view As GridView = ViewOf(UC, "GridSecLending")
-                    Dim parcels As List(Of String) = ShownIn(view, "ParcelID")
-                    Assert.Equal("Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "TranType")))
-                    Assert.Equal("Borrowed From", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0002"), "TranType")))
-                    Assert.DoesNotContain("FXG-S5H-01", parcels)
+        Try
+            OpenTab(UC, "Lending | Borrowing Transaction",
+                    Sub()
+                        Press(UC, "BtnSearch")
+                        Dim view As GridView = ViewOf(UC, "GridSecLending")
+                        Dim parcels As List(Of String) = ShownIn(view, "ParcelID")
+                        Assert.Equal("Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "TranType")))
+                        Assert.Equal("Borrowed From", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP5-0002"), "TranType")))
+                        Assert.Equal("FUND04|Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP10-01"), "qFundCode")) & "|" & CStr(view.GetRowCellValue(parcels.IndexOf("SBLP10-01"), "TranType")))
+                        Assert.DoesNotContain("SBLP5-0004", parcels)
+                        Assert.DoesNotContain("FXG-S5H-01", parcels)
 
-                    AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND02", "qStockCode", "5347", "qTrnCode", "ZO")
-                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("")
-                    Press(UC, "BtnSearch")
-                    Assert.DoesNotContain("SBLP5-0003", ShownIn(view, "ParcelID"))
-                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("ALL")
-                    Press(UC, "BtnSearch")
-                    Assert.Contains("SBLP5-0003", ShownIn(view, "ParcelID"))
-                End Sub)
+                        AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND02", "qStockCode", "5347", "qTrnCode", "ZO", "TradeDate", bizDate)
+                        Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("")
+                        Press(UC, "BtnSearch")
+                        Assert.DoesNotContain("SBLP5-0003", ShownIn(view, "ParcelID"))
+                        Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("ALL")
+                        Press(UC, "BtnSearch")
+                        Assert.Contains("SBLP5-0003", ShownIn(view, "ParcelID"))
+                    End Sub)
+        Finally
+            AppServer.Store.Delete("BoAAAPositionTrn", "ParcelID", "SBLP5-0003")
+            AppServer.Store.Delete("BoAAAPositionTrn", "ParcelID", "SBLP5-0004")
+        End Try
         Assert.Empty(Messages)
     End Sub
 

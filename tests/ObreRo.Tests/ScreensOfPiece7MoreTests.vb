@@ -157,7 +157,7 @@ Public Class ScreensOfPiece7MoreTests
                                                   End Sub)
         Assert.Equal(0, storedWithoutMaster)
         Assert.Equal({"SBLM10-01|FUND04|37.50|2026-10-31"}, listed.ToArray())
-        Assert.Equal("October lending fee", CStr(AppServer.Store.Table("BoAAAPositionTrn").Select("qMasterID = 'SBLM10-01'").Single()("Remarks")))
+        Assert.Equal("October lending fee", CStr(AppServer.Store.Table("BoAAAPositionTrn").Select("qMasterID = 'SBLM10-01' AND ISNULL(qTrnCode, '') <> 'ZO'").Single()("Remarks")))
     End Sub
 
     ' SBL > Billing Settlement: lists the unsettled SBL billings due by the settlement date (not one

@@ -176,11 +176,13 @@ Namespace Services
         End Sub
 
         Public Function GetBoAAAPositionTrn_SBL_Outstanding(ByVal GetBoBizDate As Date, ByVal SecCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetBoAAAPositionTrn_SBL_Outstanding
-            ' The lending and borrowing parcels: the lending (ZO) and borrowing (ZI) transactions that carry a parcel ID, less those reversed.
+            ' The lending and borrowing parcels outstanding on the business date: the lending (ZO) and borrowing (ZI)
+            ' transactions that carry a parcel ID, traded by that date and not matured by it, less those reversed.
             Dim result As DsProGenBo.BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qStockCode", KeyOrAll(SecCode), "qFundCode", KeyOrAll(FundCode))
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
                 If Not result.Columns.Contains("ParcelID") OrElse String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) OrElse Not {"ZO", "ZI"}.Contains(If(Text(row("qTrnCode")), "").Trim().ToUpper()) Then row.Delete() : Continue For
-                If result.Columns.Contains("ReversalFlag") AndAlso {"1", "true"}.Contains(If(Text(row("ReversalFlag")), "").Trim().ToLower()) Then row.Delete()
+                If result.Columns.Contains("ReversalFlag") AndAlso {"1", "true"}.Contains(If(Text(row("ReversalFlag")), "").Trim().ToLower()) Then row.Delete() : Continue For
+                If Not InRange(row, "TradeDate", Date.MinValue, GetBoBizDate) OrElse InRange(row, "MaturityDate", Date.MinValue, GetBoBizDate) Then row.Delete()
             Next
             result.AcceptChanges()
             Return result
