@@ -59,21 +59,25 @@ Public Class Jobs62CTests
         Assert.Equal(before, others())
     End Sub
 
-    ' UTF > Income Distribution Event, daily distribution: View lists the UTF's daily distributions of
-    ' the ex-dates chosen (UTF001 from 2 to 3 January 2026: FUND01's and FUND02's, not FUND03's of the 4th).
+    ' UTF > Income Distribution Event, daily distribution: the UTF chosen is reinvested on its open unit
+    ' pricing date (UTF001: 5 January 2026); View lists the UTF's daily distributions of the ex-dates
+    ' chosen (UTF001 from 2 to 3 January 2026: FUND01's and FUND02's, not FUND03's of the 4th).
     <Fact>
     Public Sub DailyIncomeDistributionListsTheUtfsDistributionsOfTheExDatesChosen()
         SignIn()
         Dim uc As New UcUTFHomeIncomeDistEvent
-        Dim listed As List(Of String) = Nothing
+        Dim listed As List(Of String) = Nothing, reinvestDate As Object = Nothing
         OpenTab(uc, "Income Distribution Event", Sub()
                                                      uc.xtcEvent.SelectedTabPage = uc.xtpDailyDistEvent
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbDailyStockCode").SetMyValue("UTF001")
+                                                     reinvestDate = Find(Of DateEdit)(uc, "dtpDailyReinvestDate").EditValue
                                                      Find(Of DateEdit)(uc, "dtpDailyExDateFrom").EditValue = New Date(2026, 1, 2)
                                                      Find(Of DateEdit)(uc, "dtpDailyExDateTo").EditValue = New Date(2026, 1, 3)
                                                      Press(uc, "btnDailyView")
                                                      listed = ListedIn(Find(Of GridControl)(uc, "gcDailyIncDist"), "qFundCode")
                                                  End Sub)
+        Assert.DoesNotContain("Zero or Multiple CloseFlag N.", Messages)
+        Assert.Equal(New Date(2026, 1, 5), CDate(reinvestDate))
         Assert.Equal({"FUND01", "FUND02"}, listed.ToArray())
     End Sub
 

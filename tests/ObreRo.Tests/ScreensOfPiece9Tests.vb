@@ -38,12 +38,16 @@ Public Class ScreensOfPiece9Tests
                                             Next
                                             Press(oUC, "btnSave")
                                             listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice").DataSource, DataTable)
-                                            ' One fund house's UTFs only: FHL01's UTF001 and UTF002.
+                                            ' One fund house's UTFs only: FHL01's UTF001 and UTF002; FH5's UTF5GRW, UTF5INC and UTF5MMF.
                                             Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbIFundHouse").SetMyValue("FHL01")
                                             Press(oUC, "btnNew")
-                                            fundHouseRows = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice"), "qStockCode")
+                                            fundHouseRows = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice"), "qStockCode").OrderBy(Function(c) c).ToList()
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbIFundHouse").SetMyValue("FH5")
+                                            Press(oUC, "btnNew")
+                                            fundHouseRows.AddRange(ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice"), "qStockCode").OrderBy(Function(c) c))
                                         End Sub)
-        Assert.Equal({"UTF001", "UTF002"}, fundHouseRows.OrderBy(Function(c) c).ToArray())
+        Assert.DoesNotContain("No Stock Code can be found.", Messages)
+        Assert.Equal({"UTF001", "UTF002", "UTF5GRW", "UTF5INC", "UTF5MMF"}, fundHouseRows.ToArray())
         Assert.Contains("Saved!", Messages)
         For i As Integer = 0 To savedCodes.Count - 1
             Dim stored = FendarenServices.RadarUTFService.GetUnitPricesTrnbyStockValuedate(savedCodes(i), valueDate)
