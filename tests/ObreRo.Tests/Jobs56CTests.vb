@@ -43,46 +43,53 @@ Public Class Jobs56CTests
 
     ' BOND > Bond Transaction, Sell: List Holding of MGS2030 offers FUND02's parcel BAPCL0201 (BAMST0201, the
     ' 5,000,000 Bond Analytic lists); picked, Pro-rate fill puts the 1,000,000 asked on it and the sale is saved
-    ' against that position. Until the back office books it, List Holding shows those units frozen (issue 61 part 2).
+    ' against that position. Until the back office books it, List Holding shows those units frozen (issue 61 part 2)
+    ' and no longer free to sell: a sale of 4,500,000 then fills the free units alone and is refused (issue 67).
     <Fact>
     Public Sub BondParcelIsListedAndSoldWithProRateFill()
         SignIn()
         Dim uc As New UcRBBondTransaction
         uc.set_Flag(True)
         Dim remark As String = "Jobs56C sale " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim held As String = Nothing, allocated As List(Of String) = Nothing
-        Dim frozen As New List(Of Double)
-        Dim listHolding = Sub(pick As Boolean)
-                              WhenShown(Of FormRBBndHolding)(Sub(f)
-                                                                 Dim view = ViewOf(f, "gcBondHolding")
-                                                                 Dim row As Integer = ShownIn(view, "qMasterID").IndexOf("BAMST0201")
-                                                                 held = view.GetRowCellValue(row, "qFundCode") & " " & view.GetRowCellValue(row, "ParcelID") & " " & CDbl(view.GetRowCellValue(row, "TTLUnit"))
-                                                                 frozen.Add(CDbl(view.GetRowCellValue(row, "TotalFreezeUnit")))
-                                                                 If Not pick Then Return
-                                                                 view.FocusedRowHandle = row
-                                                                 view.SelectRow(row)
-                                                                 Press(f, "btnBndSelect")
-                                                             End Sub)
-                              Press(uc, "btnListHolding")
-                          End Sub
-        OpenTab(uc, "Bond Transaction Screen", Sub()
-                                                   Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 1
-                                                   EnterDeal(uc, "MGS2030", "1000000", 101.3D, remark)
-                                                   listHolding(True)
-                                                   Press(uc, "BtnProRateFill")
-                                                   allocated = ShownIn(ViewOf(uc, "gcBondPurchase"), "AllocateUnit")
-                                                   Press(uc, "btnBondSave")
-                                                   Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 1
-                                                   EnterDeal(uc, "MGS2030", "1000000", 101.3D, "")
-                                                   listHolding(False)
-                                               End Sub)
-        Assert.Equal("FUND02 BAPCL0201 5000000", held)
-        Assert.Equal({1000000D}, allocated.Select(Function(u) CDec(u)).ToArray())
-        Assert.Contains("1 record(s) uploaded.", Messages)
-        Dim sale As DataRow = AppServer.Store.Table("FoBndPositionTrn").Select().Single(Function(r) Convert.ToString(r("Remarks")) = remark)
-        Assert.Equal("FUND02 BAMST0201 BAPCL0201 1000000", sale("qFundCode") & " " & sale("BndBuyTrnID") & " " & sale("ParID") & " " & CDbl(sale("FaceValue")))
-        ' the parcel still holds its 5,000,000, 1,000,000 more of it frozen by the sale not yet booked
-        Assert.Equal(frozen(0) + 1000000.0, frozen(1))
+        Dim allocated As New List(Of List(Of String)), free As New List(Of Double), frozen As New List(Of Double), parcel As String = Nothing
+        Dim sell = Sub(faceValue As String, saleRemark As String)
+                       Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 1
+                       EnterDeal(uc, "MGS2030", faceValue, 101.3D, saleRemark)
+                       WhenShown(Of FormRBBndHolding)(Sub(f)
+                                                          Dim view = ViewOf(f, "gcBondHolding")
+                                                          Dim row As Integer = ShownIn(view, "qMasterID").IndexOf("BAMST0201")
+                                                          parcel = view.GetRowCellValue(row, "qFundCode") & " " & view.GetRowCellValue(row, "ParcelID")
+                                                          free.Add(CDbl(view.GetRowCellValue(row, "TTLUnit")))
+                                                          frozen.Add(CDbl(view.GetRowCellValue(row, "TotalFreezeUnit")))
+                                                          view.FocusedRowHandle = row
+                                                          view.SelectRow(row)
+                                                          Press(f, "btnBndSelect")
+                                                      End Sub)
+                       Press(uc, "btnListHolding")
+                       Press(uc, "BtnProRateFill")
+                       allocated.Add(ShownIn(ViewOf(uc, "gcBondPurchase"), "AllocateUnit"))
+                       Press(uc, "btnBondSave")
+                   End Sub
+        Try
+            OpenTab(uc, "Bond Transaction Screen", Sub()
+                                                       sell("1000000", remark)
+                                                       sell("4500000", remark & " again")
+                                                   End Sub)
+            Assert.Equal("FUND02 BAPCL0201", parcel)
+            Assert.Equal({5000000.0, 5000000.0}, {free(0) + frozen(0), free(1) + frozen(1)})
+            Assert.Equal({1000000D}, allocated(0).Select(Function(u) CDec(u)).ToArray())
+            Assert.Contains("1 record(s) uploaded.", Messages)
+            Dim sale As DataRow = AppServer.Store.Table("FoBndPositionTrn").Select().Single(Function(r) Convert.ToString(r("Remarks")) = remark)
+            Assert.Equal("FUND02 BAMST0201 BAPCL0201 1000000", sale("qFundCode") & " " & sale("BndBuyTrnID") & " " & sale("ParID") & " " & CDbl(sale("FaceValue")))
+            ' the parcel still holds its 5,000,000, 1,000,000 more of it frozen by the sale not yet booked
+            Assert.Equal(frozen(0) + 1000000.0, frozen(1))
+            ' the second sale is filled with the free units alone, which fall short of it: refused, nothing saved
+            Assert.Equal({CDec(free(1))}, allocated(1).Select(Function(u) CDec(u)).ToArray())
+            Assert.Contains(MYLanguage.Str_AllocatedUnitnotMatch, Messages)
+            Assert.DoesNotContain(AppServer.Store.Table("FoBndPositionTrn").Select(), Function(r) Convert.ToString(r("Remarks")) = remark & " again")
+        Finally
+            AppServer.Store.Delete("FoBndPositionTrn", "Remarks", remark)
+        End Try
     End Sub
 
     ''' <summary>Keys the deal's bond, total face value, counterparty, price and remark as the user does, each

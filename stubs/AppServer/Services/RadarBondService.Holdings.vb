@@ -8,10 +8,11 @@ Namespace Services
         ''' The parcels of the bond held (by the fund, where one is named) on the accounting date: each position's
         ''' last history row up to that day (BoAAAPositionMstHst) with units left, oldest purchase first. A row
         ''' names its position (qMasterID, also BndBuyTrnID, the purchase a sale is booked against), its parcel
-        ''' (ParcelID, also ParcID), purchase date, units held (TTLUnit), market value, units frozen (as repo
-        ''' collateral, BoCshCollateralMstTrn, or by a front office sale not yet booked), price, purchase yield and
-        ''' the fund's unit trust flag, and comes in the allocation table of the sell grid with the fund's veto and
-        ''' limit room (BndDTwithLimit).
+        ''' (ParcelID, also ParcID), purchase date, units free to sell (TTLUnit: held less frozen), market value,
+        ''' units frozen (TotalFreezeUnit: as repo collateral, BoCshCollateralMstTrn, or by a front office sale not
+        ''' yet booked), price, purchase yield and the fund's unit trust flag, and comes in the allocation table of
+        ''' the sell grid with the fund's veto and limit room (BndDTwithLimit): the sell grid is this table (List
+        ''' Holding hands its own back), and its checks and Pro Rate Fill go by TTLUnit.
         ''' </summary>
         Private Function BondHoldings(ByVal stockCode As String, ByVal fundCode As String, ByVal accDate As Date, ByVal days As Integer, ByVal action As String) As DataTable
             Dim result As New DataTable("BoAAAPositionMstHst")
@@ -32,13 +33,13 @@ Namespace Services
                 Next
                 row("BndBuyTrnID") = row("qMasterID")
                 row("ParcID") = row("ParcelID")
-                row("TTLUnit") = Num(position("UnitFaceValue"))
                 row("NewMarketValueSC") = If(position.Table.Columns.Contains("MarketValueSC"), Num(position("MarketValueSC")), 0)
                 ' Frozen: the units held as repo collateral, and those of the front office sales of the position saved and
                 ' not yet booked (Uploaded T) nor cancelled (C, AC, BC, OC), which the back office books against it.
                 Dim pendingSales As Double = Table("FoBndPositionTrn").Select().Where(Function(t) Matches(t, {"BndBuyTrnID", Text(position("qMasterID"))}) AndAlso If(Text(t("qTrnCode")), "").ToUpper().EndsWith("S") AndAlso
                                                                                         Not {"T", "C", "AC", "BC", "OC"}.Contains(If(Text(t("Uploaded")), "").Trim().ToUpper())).Sum(Function(t) Num(t("FaceValue")))
                 row("TotalFreezeUnit") = Table("BoCshCollateralMstTrn").Select().Where(Function(c) Matches(c, {"qMasterID", Text(position("qMasterID"))})).Sum(Function(c) Num(c("FaceValue"))) + pendingSales
+                row("TTLUnit") = Num(position("UnitFaceValue")) - CDbl(row("TotalFreezeUnit"))
                 row("UTFlag") = CInt(Num(Desc("UTFlag", "aaAAAFundSdf", "qFundCode", Text(position("qFundCode")))))
                 result.Rows.Add(row)
             Next
