@@ -94,7 +94,7 @@ Public Class Jobs56CTests
 
     ''' <summary>Keys the deal's bond, total face value, counterparty, price and remark as the user does, each
     ''' editor left as on moving on (the screen works the price, yield and accrued interest out then).</summary>
-    Private Sub EnterDeal(ByVal uc As UcRBBondTransaction, ByVal stockCode As String, ByVal faceValue As String, ByVal price As Decimal, ByVal remark As String)
+    Friend Shared Sub EnterDeal(ByVal uc As UcRBBondTransaction, ByVal stockCode As String, ByVal faceValue As String, ByVal price As Decimal, ByVal remark As String)
         Dim leave As Action(Of Control) = Sub(c) GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
         Dim stock As LookUpEdit = Find(Of LookUpEdit)(uc, "cmbBndStock")
         stock.EditValue = stockCode

@@ -11,7 +11,8 @@ Namespace Services
             ' with what the back office books a deal by (ProcessingService.BndBackDatedTranwithUpdateStatus): the
             ' position bought (a purchase is its own, BndBuyTrnID, in the parcel ParID of the save) or the parcel
             ' sold (the BndBuyTrnID and ParcID of the holding row sent), its amounts, fees, rate and dates.
-            ' Uploaded is the row's limit check (F within its limits, AB/BB breached).
+            ' Uploaded is the row's limit check (F within its limits, AB/BB breached); a breached row carries the
+            ' breach it raises (qOrderBreachID, BondBreach), one within its limits N/A, as an equity order does.
             Dim result As New dsProBndFo.FoBndPositionTrnDataTable
             ' The rows of one save are one order (parcel): the trade screens pick it by its ParID.
             Dim parID As String = NextNo("PAR")
@@ -23,18 +24,41 @@ Namespace Services
                 Dim cost As Double = If(DTView.Columns.Contains("MarketValue"), Num(row("MarketValue")), units * CalcPrice / 100)
                 Dim accrued As Double = If(DTView.Columns.Contains("AccruedInt"), Num(row("AccruedInt")), 0)
                 Dim sold As Boolean = Text(value(row, "BndBuyTrnID")) <> ""
+                Dim upFlag As String = If(Text(value(row, "UpFlag")), "")
+                Dim rate As Double = If(Num(value(row, "ExchangeRate")) > 0, Num(value(row, "ExchangeRate")), 1)
+                Dim proceed As Double = If(DTView.Columns.Contains("Proceed"), Num(row("Proceed")), cost)
+                Dim breachID As String = If(upFlag = "AB" OrElse upFlag = "BB", BondBreach(Text(row("qFundCode")), BndStock, DealDate, CalcPrice, rate, units, proceed), "N/A")
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
-                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(DTView.Columns.Contains("Proceed"), Num(row("Proceed")), cost),
+                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", proceed,
                        "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
-                       "Uploaded", If(DTView.Columns.Contains("UpFlag"), Text(row("UpFlag")), ""), "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName,
+                       "Uploaded", upFlag, "qOrderBreachID", breachID, "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName,
                        "qBndOrderID", trnID, "ParID", If(sold, Text(value(row, "ParcID")), parID), "OrderUnitFaceValue", units, "Cost", cost, "BookValue", cost, "AccInt", accrued, "AccruedInt", accrued,
                        "OrderPriceMin", CalcPrice, "OrderYield", CalcBuyYield, "OrderWSPrice", CalcPrice2, "OrderWSYield", 0, "LCD", LCD, "NCD", NCD,
-                       "BndBuyTrnID", If(sold, Text(value(row, "BndBuyTrnID")), trnID), "qTranMethod", TranMethod, "ExchgRateSF", If(Num(value(row, "ExchangeRate")) > 0, Num(value(row, "ExchangeRate")), 1),
+                       "BndBuyTrnID", If(sold, Text(value(row, "BndBuyTrnID")), trnID), "qTranMethod", TranMethod, "ExchgRateSF", rate,
                        "WSPrice", CalcPrice2, "WSYield", CalcBuyYield, "WSProfit", Num(value(row, "WSProfit")), "WSSettledValue", Num(value(row, "WSSettledValue")), "OtherFees", Num(value(row, "OtherFees")),
                        "qInstructionID", If(Text(value(row, "InstructionID")), ""), "qInvType", If(Text(value(row, "qInvType")), ""), "AutoIncomeWithdrawal", If(Text(value(row, "AutoIncomeWithdrawal")), ""))
                 result.Merge(Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qBndTrnID", trnID))
             Next
             Return result
+        End Function
+
+        ''' <summary>
+        ''' The breach a bond trade over its limit raises, as an equity order over its limit gets one on its save: a
+        ''' new breach ID (BRTn) whose approval row waits (P) for Breach Approval under BND (an allocation breach,
+        ''' ALO) with the trade's fund, stock, date, price, rate and face value, and a detail row for each limit of
+        ''' the fund that its proceeds exceed (LimitStore.BreachDetails, as the equity limit breaches list them).
+        ''' </summary>
+        Private Function BondBreach(ByVal fundCode As String, ByVal stockCode As String, ByVal tradeDate As Date, ByVal price As Double, ByVal rate As Double, ByVal units As Double, ByVal proceed As Double) As String
+            Dim breachID As String = NextNo("BRT")
+            Dim keyedBy As String = LastUser()
+            Insert("_FoAAABreachAprTrn", "qBreachID", breachID, "TradeDate", tradeDate.Date, "qFundCode", fundCode, "qStockCode", stockCode, "qProductType", "BND", "BreachType", "ALO", "Price", price,
+                   "ExchangeRate", rate, "FaceValue", units, "ApprovalFlag", "P", "Remarks", "N/A", "ApprovedTime", New Date(3000, 1, 1), "ApprovedBy", "N/A", "KeyInBy", keyedBy, "KeyInDate", Now)
+            For Each breach As DataRow In BreachDetails(Nothing, fundCode, stockCode, proceed).Rows
+                Dim attribute As DataRow = StoreRows("_Limit_StockAttribute", "qStockCode", stockCode, "LimitType", Text(breach("LimitType"))).Rows.Cast(Of DataRow)().FirstOrDefault()
+                Insert("_FoAAABreachDetailTrn", "qBreachID", breachID, "qFundCode", fundCode, "qStockCode", stockCode, "LimitType", breach("LimitType"), "Attribute", If(attribute Is Nothing, "", Text(attribute("Attribute"))),
+                       "RuleMax", breach("RuleMax"), "OrderUsed", Num(breach("OrderUsed")) + Num(breach("OrderAmount")), "KeyInBy", keyedBy, "KeyInDate", Now)
+            Next
+            Return breachID
         End Function
 
         Public Function AddFoBndTransactionWS(ByVal ToTable As DataTable, ByVal BndStock As String, ByVal TranMethod As String, ByVal stOrderBreachID As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal SettCurr As String, ByVal CalcCoupon As Decimal, ByVal CalcBuyYield As Decimal, ByVal CounterParty As String, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal FrontBack As Boolean, ByVal MaturityDt As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal AccDate As Date, ByVal CalcMargin As Decimal, ByVal CrossTrade As Integer, ByVal PriceType As String, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal calcMarginYield As Decimal, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double, ByVal arg34 As Boolean, ByVal arg35 As String, ByVal arg36 As Boolean) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.AddFoBndTransactionWS
