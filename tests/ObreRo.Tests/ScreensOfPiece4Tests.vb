@@ -564,7 +564,7 @@ Public Class ScreensOfPiece4Tests
         Assert.Empty(Messages)
     End Sub
 
-    ' The bond list ("List All") offers the bonds alone; a bond picked shows its funds' holdings.
+    ' The bond list ("List All") offers the bonds alone; a bond picked shows its funds' holdings and orders.
     <Fact>
     Public Sub BondStockViewSumsTheFundsHoldingsAndOpenPositionsOfABond()
         SignIn()
@@ -588,7 +588,15 @@ Public Class ScreensOfPiece4Tests
                                                Dim position As Integer = FindRow(grid, "qFundCode", "FUND01")
                                                Assert.Equal(0.99, CDbl(grid.GetRowCellValue(position, "MVP")))
                                                Assert.Equal(0.0, CDbl(grid.GetRowCellValue(position, "UnGnLP")))
-                                               Assert.Equal(1200.5D, CDec(grid.GetRowCellValue(position, "AccruedInterest")))
+                                               ' MGS2030 lists its funds' orders and trades, each with the interest accrued to its value
+                                               ' date and the yield of its price: FUND02's 500,000 at 101.3 of 3 Dec 2026, 171 days into
+                                               ' the coupon year (3.9%, actual/actual), 9,135.62 at 3.50% (issue 67).
+                                               stock.SetMyValue("MGS2030")
+                                               grid = View(screen, "GridFund")
+                                               Dim trade As Integer = FindRow(grid, "UnitFaceValue", 500000D)
+                                               Assert.Equal("FUND02", grid.GetRowCellValue(trade, "qFundCode"))
+                                               Assert.Equal(9135.62D, CDec(grid.GetRowCellValue(trade, "AccruedInterest")))
+                                               Assert.Equal(0.035, CDbl(grid.GetRowCellValue(trade, "PurchaseYTM")), 4)
                                            End Sub)
         Assert.Contains("GII2031", offered)
         Assert.Contains("MGS2030", offered)

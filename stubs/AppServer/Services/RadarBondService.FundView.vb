@@ -10,10 +10,16 @@ Namespace Services
             Return GroupRows(New DsProBndBo.sp_GetBndMstFundViewDataTable, FundGrpCode, "qProductType", ProductType)
         End Function
 
+        ''' <summary>The bond orders and trades of the group's funds (not cancelled), which the fund view adds to the holdings.</summary>
+        Public Function GetFoBondFundView(ByVal FundGrpCode As String) As dsProBndFo.FoBndFundViewDataTable Implements IRadarBondService.GetFoBondFundView
+            Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
+            Return BondTrades(New dsProBndFo.FoBndFundViewDataTable, Function(r) OfFunds(r, funds))
+        End Function
+
         ''' <summary>
-        ''' The bond orders and trades of the group's funds (FoBndPositionTrn, not cancelled), which the fund
-        ''' view adds to the holdings: each at its face value, price and cost as dealt (a sale, trade code
-        ''' ending in S, as negative face, cost and interest) and its rate (1 where none is stored), with the
+        ''' The bond orders and trades (FoBndPositionTrn) picked, as the fund and stock views list them: each
+        ''' at its face value, price and cost as dealt (a sale, trade code ending in S, as negative face, cost
+        ''' and interest) and its rate (1 where none is stored), with the
         ''' bond's name, currency, asset class and sectors as its masters hold them, and worked out on its
         ''' value date (else its payment, settlement or trade date, else the business date) from the bond's
         ''' coupon, frequency, day-count basis and maturity (aaBndSecurityPdf): the interest accrued
@@ -21,10 +27,8 @@ Namespace Services
         ''' Term 0, GetShortTermBndYield), the years to maturity and the change of its price on 100 of face
         ''' for a basis point of yield (PVBP).
         ''' </summary>
-        Public Function GetFoBondFundView(ByVal FundGrpCode As String) As dsProBndFo.FoBndFundViewDataTable Implements IRadarBondService.GetFoBondFundView
-            Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
-            Dim result As New dsProBndFo.FoBndFundViewDataTable
-            For Each order As DataRow In Table("FoBndPositionTrn").Select().Where(Function(r) OfFunds(r, funds))
+        Private Function BondTrades(Of T As DataTable)(ByVal result As T, ByVal picked As Func(Of DataRow, Boolean)) As T
+            For Each order As DataRow In Table("FoBndPositionTrn").Select().Where(picked)
                 Dim field = Function(c As String) If(order.Table.Columns.Contains(c), order(c), DBNull.Value)
                 Dim stock As String = Text(order("qStockCode"))
                 Dim bond = Function(c As String) Desc(c, "aaBndSecurityPdf", "qStockCode", stock)
@@ -54,23 +58,25 @@ Namespace Services
                     End If
                 End If
                 Dim row As DataRow = result.NewRow()
-                row("BndBuyTrnID") = If(Text(field("qBndTrnID")), "")
-                row("qStockCode") = stock
-                row("StockName") = master("StockName")
-                row("StockCurrency") = master("StockCurrency")
-                row("qAssetClass") = master("qAssetClass")
-                row("qIntSector") = master("qIntSector")
-                row("qKLSESector") = master("qKLSESector")
-                row("SectorName") = Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", master("qKLSESector"))
-                row("FaceValue") = sign * face
-                row("Price") = price
-                row("Cost") = sign * cost
-                row("AccInt") = sign * accrued
-                row("ExchgRateSF") = If(Num(field("ExchgRateSF")) > 0, Num(field("ExchgRateSF")), 1)
-                row("Yield") = yield
-                row("MaturityDate") = maturity
-                row("Tenor") = years
-                row("PVBP") = pvbp
+                Dim put = Sub(c As String, v As Object) If result.Columns.Contains(c) Then row(c) = If(result.Columns(c).DataType Is GetType(String), ToType(v, GetType(String)), v)
+                put("BndBuyTrnID", If(Text(field("qBndTrnID")), ""))
+                put("qFundCode", field("qFundCode"))
+                put("qStockCode", stock)
+                put("StockName", master("StockName"))
+                put("StockCurrency", master("StockCurrency"))
+                put("qAssetClass", master("qAssetClass"))
+                put("qIntSector", master("qIntSector"))
+                put("qKLSESector", master("qKLSESector"))
+                put("SectorName", Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", master("qKLSESector")))
+                put("FaceValue", sign * face)
+                put("Price", price)
+                put("Cost", sign * cost)
+                put("AccInt", sign * accrued)
+                put("ExchgRateSF", If(Num(field("ExchgRateSF")) > 0, Num(field("ExchgRateSF")), 1))
+                put("Yield", yield)
+                put("MaturityDate", maturity)
+                put("Tenor", years)
+                put("PVBP", pvbp)
                 result.Rows.Add(row)
             Next
             result.AcceptChanges()

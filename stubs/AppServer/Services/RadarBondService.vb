@@ -286,7 +286,9 @@ Namespace Services
         End Function
 
         Public Function GetFoBondStockView(ByVal StockCode As String) As dsProBndFo.FoBndStockViewDataTable Implements IRadarBondService.GetFoBondStockView
-            Return FilteredFrom("FoBndPositionTrn", New dsProBndFo.FoBndStockViewDataTable, "qStockCode", StockCode)
+            ' The bond's orders and trades of every fund (not cancelled), worked out as the fund view works them
+            ' (BondTrades: accrued interest, yield, years to maturity, PVBP), each under its fund.
+            Return BondTrades(New dsProBndFo.FoBndStockViewDataTable, Function(r) Matches(r, {"qStockCode", StockCode}) AndAlso Not Same(r("Uploaded"), "C"))
         End Function
 
         Public Function GetHoldingbyHistDateStockFund(ByVal BizDate As Date, ByVal StockCode As String, ByVal arg2 As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetHoldingbyHistDateStockFund
