@@ -129,9 +129,9 @@ Public Class ScreensOfPiece7Tests
 
     ' ANALYTIC > Fund Analytics opens; Bond Analytic shows a fund's index benchmark and, refreshed on a
     ' benchmark, lists the fund's bonds and their holding period returns; a yield spread of 0.5% on
-    ' MGS2030 (3.885% half-yearly to 15 Aug 2030, yield 3.52%, price 101.25) prices it at 4.02% on the last
-    ' business day (14 Dec 2026: 99.5391, moving toward 100 as the days pass), its 5,000,000 of face then
-    ' moving by the projected value less 5,062,500 (-85,544.35 on 14 Dec).
+    ' MGS2030 (the bond held: 3.9% yearly to 15 Jun 2030, yield 3.51%, price 101.25) prices it at 4.01% on the
+    ' last business day (14 Dec 2026: 99.6280, moving toward 100 as the days pass), its 5,000,000 of face then
+    ' moving by the projected value less 5,062,500 (-81,097.74 on 14 Dec).
     <Fact>
     Public Sub FundAndBondAnalyticsOpen()
         SignIn()
@@ -163,6 +163,7 @@ Public Class ScreensOfPiece7Tests
         ' 3 months: the two bonds' returns weighted by their share of NAV, annualised.
         Assert.Equal(0.037, CDbl(returns.Select("BHRItems = 'Fund'")(0)("BHRM3")), 3)
         Dim price As Double = CDbl(projected("ProjPrice"))
+        Assert.Equal("0.039 1 2030-06-15", CDbl(projected("Coupon")) & " " & CInt(projected("Frequency")) & " " & CDate(projected("MaturityDate")).ToString("yyyy-MM-dd"))
         Assert.InRange(price, 99.45, 99.75)
         Assert.InRange(CDbl(projected("CleanMVDiff")), price * 50000 - 5062500 - 5, price * 50000 - 5062500 + 5)
     End Sub
