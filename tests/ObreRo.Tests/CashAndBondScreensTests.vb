@@ -102,7 +102,8 @@ Public Class CashAndBondScreensTests
         Assert.Equal(0, viewersWithout)
     End Sub
 
-    ' PORTFOLIO > Cash Deal Entry: the screen opens clean; Save with the fields empty asks nothing and
+    ' PORTFOLIO > Cash Deal Entry: the screen opens clean, its transaction types and accrual choices as
+    ' their designers give them; Save with the fields empty asks nothing and
     ' saves nothing; the financial institution and money market type are picked from their lists, and
     ' the settlement currency left gives the fund's custodian for it and its fee; a back-dated
     ' FD placement works out its interest (1,000,000 at 3.65% for 30 days of a 365-day year) and,
@@ -115,9 +116,10 @@ Public Class CashAndBondScreensTests
         Dim remark As String = "S5A placement " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim onOpen As String() = Nothing, afterEmptySave As String() = Nothing, interest As String = Nothing, amountAfter As String = Nothing
         Dim fiListed As Integer = 0, mmTypes As String() = Nothing, custodian As String = Nothing
-        Dim listedFunds As List(Of String) = Nothing, listedDates As List(Of String) = Nothing, listedIds As List(Of String) = Nothing, reloaded As String = Nothing
+        Dim listedFunds As List(Of String) = Nothing, listedDates As List(Of String) = Nothing, listedIds As List(Of String) = Nothing, reloaded As String = Nothing, choices As String = Nothing
         OpenTab(uc, "Placement Entry", Sub()
                                            onOpen = Messages.ToArray()
+                                           choices = String.Join("|", {"cmbTrnType", "cmbCshAccruedValuation"}.SelectMany(Function(n) Find(Of ComboBoxEdit)(uc, n).Properties.Items.Cast(Of Object)()))
                                            Press(uc, "btnSave")
                                            afterEmptySave = Messages.ToArray()
                                            Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
@@ -157,6 +159,7 @@ Public Class CashAndBondScreensTests
                                            reloaded = String.Join(" ", Find(Of TextEdit)(uc, "txtTrnID").Text, Find(Of TextEdit)(uc, "txtAmount").Text, Find(Of CalcEdit)(uc, "calcIntRate").Value, Find(Of RichTextBox)(uc, "rtbRemarks").Text, Find(Of ComboBoxEdit)(uc, "CmdTranCode").Text)
                                        End Sub)
         Assert.Empty(onOpen)
+        Assert.Equal("New Placement|Edit / Reversal|0 - Start accrual on T+1 day|1 - Start accrual on T Day", choices)
         Assert.Empty(afterEmptySave)
         Assert.Equal(AppServer.Store.Table("aaCshCounterPartyPdf").Rows.Count, fiListed)
         Assert.Equal({"FDP"}, mmTypes)
