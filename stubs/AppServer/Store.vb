@@ -27,12 +27,31 @@ Public Module Store
                     data.Merge(part, False, MissingSchemaAction.Add)
                 Next
             End If
+            CompleteFunds(data)
             For Each table As DataTable In data.Tables
                 table.AcceptChanges()
             Next
             s_Data = data
             s_RunNo.Clear()
         End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Gives each fund row every column that a fund the wizard saves carries (RS_SDFTran's aaAAAFundSdf),
+    ''' as the wizard and the fund list read them: where the sample row holds none, the wizard's value for
+    ''' none (N/A for an agent, 1 Jan 3000 for a date), cycle 0, else empty text, 0 or false.
+    ''' </summary>
+    Private Sub CompleteFunds(ByVal data As DataSet)
+        If Not data.Tables.Contains("aaAAAFundSdf") Then Return
+        Dim funds As DataTable = data.Tables("aaAAAFundSdf")
+        Dim none As New Dictionary(Of String, Object) From {{"AgentCode", "N/A"}, {"LicenseAgent", "N/A"}, {"FundCycle", "0"}}
+        For Each column As DataColumn In New FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAAFundSdfDataTable().Columns
+            If Not none.ContainsKey(column.ColumnName) Then none(column.ColumnName) = If(column.DataType Is GetType(String), "", If(column.DataType Is GetType(Date), New Date(3000, 1, 1), If(column.DataType Is GetType(Boolean), CObj(False), 0)))
+            If Not funds.Columns.Contains(column.ColumnName) Then funds.Columns.Add(column.ColumnName, GetType(String))
+            For Each row As DataRow In funds.Rows
+                If IsDBNull(row(column.ColumnName)) Then row(column.ColumnName) = ToType(none(column.ColumnName), funds.Columns(column.ColumnName).DataType)
+            Next
+        Next
     End Sub
 
     ''' <summary>The store's table of that name (an empty one when the store has none).</summary>

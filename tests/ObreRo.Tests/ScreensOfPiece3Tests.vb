@@ -147,22 +147,87 @@ Public Class ScreensOfPiece3Tests
         Assert.Equal("4", Setting("PriceDecimalPlaces"))
     End Sub
 
+    ' DDSF1 is stored with its code, company, names, currency and prefix only: Duplicate copies it with no
+    ' agent (N/A, as the wizard keeps none); its wizard opens on what it holds and, with the fields the
+    ' wizard requires filled in, saves it.
     <Fact>
-    Public Sub PortfolioFundListListsTheFundsAndRefusesToDeleteOne()
+    Public Sub PortfolioFundListListsEditsAndDuplicatesTheFundsAndRefusesToDeleteOne()
         SignIn()
+        Dim code As String = "D69" & DateTime.Now.Ticks.ToString().Substring(12)
+        Dim touched As String() = {"aaAAAFundSdf", "aaAAAFundGrpSdf", "aaAAAFundGrpAssignSdf", "aaAAAAddressSdf", "aaAAAFundSdfExt", "aaAAAFundChargeSdf", "BoAAAFeeAccrualSdf", "FoEqtBrokerPdf"}
+        Dim before As DataTable() = touched.Select(Function(t) AppServer.Store.Table(t).Copy()).ToArray()
+        Dim loaded As String = Nothing
         Dim oUC As New UCFundList
-        OpenTabCheckingLoad(oUC, "Portfolio Fund SDF", Sub()
-                                           Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                           Assert.Contains("FUND01", ListedIn(grid._Grid, "qFundCode"))
-                                           Assert.Contains("FUND02", ListedIn(grid._Grid, "qFundCode"))
-                                           Dim count As Integer = ListedIn(grid._Grid, "qFundCode").Count
-                                           grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("FUND02")
-                                           grid._ToolBar.Items("ToolStripButton4").PerformClick()
-                                           Assert.Contains(MYLanguage.Str_RestrictDeleteFund, Messages)
-                                           grid._ToolBar.Items("ToolStripButton2").PerformClick()
-                                           Assert.Equal(count, ListedIn(grid._Grid, "qFundCode").Count)
-                                           Assert.Contains(StoreRows("aaAAAFundSdf"), Function(r) Convert.ToString(r("qFundCode")) = "FUND02")
-                                       End Sub)
+        Try
+            OpenTabCheckingLoad(oUC, "Portfolio Fund SDF", Sub()
+                                               Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                               Assert.Contains("FUND01", ListedIn(grid._Grid, "qFundCode"))
+                                               Assert.Contains("FUND02", ListedIn(grid._Grid, "qFundCode"))
+                                               Dim count As Integer = ListedIn(grid._Grid, "qFundCode").Count
+                                               grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("FUND02")
+                                               grid._ToolBar.Items("ToolStripButton4").PerformClick()
+                                               Assert.Contains(MYLanguage.Str_RestrictDeleteFund, Messages)
+                                               grid._ToolBar.Items("ToolStripButton2").PerformClick()
+                                               Assert.Equal(count, ListedIn(grid._Grid, "qFundCode").Count)
+                                               Assert.Contains(StoreRows("aaAAAFundSdf"), Function(r) Convert.ToString(r("qFundCode")) = "FUND02")
+
+                                               Dim seen As Integer = Messages.Count
+                                               WhenShown(Of FormFundDuplicate)(Sub(f)
+                                                                                   Find(Of TextEdit)(f, "TxtTarFundCode").Text = code
+                                                                                   Find(Of TextEdit)(f, "TxtTarFundPrefix").Text = code
+                                                                                   Find(Of TextEdit)(f, "TxtTarFundName").Text = "Delta Structured Fund II"
+                                                                                   Find(Of TextEdit)(f, "TxtTarFundDesc").Text = "Copy of Delta Structured Fund"
+                                                                                   Answers.Enqueue(DialogResult.Yes)
+                                                                                   Press(f, "BtnDuplicate")
+                                                                               End Sub)
+                                               grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("DDSF1")
+                                               grid._ToolBar.Items("ToolStripButton1").PerformClick()
+                                               Assert.Contains(code, ListedIn(grid._Grid, "qFundCode"))
+                                               Assert.Equal({MYLanguage.Str_ConfirmDuplicateFund, MYLanguage.Str_NewFund & code & MYLanguage.Str_Created}, Messages.Skip(seen).ToArray())
+
+                                               WhenShown(Of FormFundWizard)(Sub(f)
+                                                                                loaded = Find(Of TextEdit)(f, "txtFundName").Text & " " & Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbCurCode").EditValue.ToString()
+                                                                                Dim required As New Dictionary(Of String, String) From {{"CmbCshInvType", "AFS"}, {"CmbInvType", "AFS"}, {"CmbEqtInvType", "AFS"}, {"CmbBndInvType", "AFS"},
+                                                                                    {"CmbFundStrategy", "INCOME"}, {"CmbFundType", "PM"}, {"CmbFundCDSAccount", "CDSACC01"}, {"CmbFundCustodian", "CUST01"}, {"CmbFundManager", "MANAGE01"},
+                                                                                    {"CmbForignLiquidityCurrency", "USD"}, {"CmbPaymentEntityFor", "PE1"}, {"CmbPaymentEntityLoc", "PE1"}, {"cmbFundCountry", "MY"}, {"CmbBndTranMethod", "WAC"},
+                                                                                    {"CmbPricingCur", "MYR"}, {"CmbIndexBenchMark", "INDEXB01"}, {"CmbCashCPGroup", "CSHCPG01"}, {"CmbDEVSource", "1"}, {"CmbEQTSource", "1"}, {"CmbBNDSource", "1"},
+                                                                                    {"txtRiskFactor", "1"}, {"txtMaxPriceFall", "10"}, {"txtMaxPriceRise", "10"}, {"txtUPCapSettLef", "2"}, {"txtExternalBankAccNo", "DD1-EXT-01"}, {"txtAddress", "2 Jalan Delta"}}
+                                                                                For Each field In required
+                                                                                    Dim edit As Control = AllControls(f).First(Function(c) c.Name = field.Key)
+                                                                                    If TypeOf edit Is FendarenControls.FendarenLookUpEdit Then CType(edit, FendarenControls.FendarenLookUpEdit).SetMyValue(field.Value) Else CType(edit, BaseEdit).EditValue = field.Value
+                                                                                Next
+                                                                                Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "Wizard")
+                                                                                Do While wizard.SelectedPageIndex < wizard.Pages.Count - 1
+                                                                                    Dim page As Integer = wizard.SelectedPageIndex
+                                                                                    WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                                    Assert.NotEqual(page, wizard.SelectedPageIndex)
+                                                                                Loop
+                                                                                WizardButton(wizard, wizard.FinishText).PerformClick()
+                                                                            End Sub)
+                                               seen = Messages.Count
+                                               grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("DDSF1")
+                                               grid._ToolBar.Items("ToolStripButton3").PerformClick()
+                                               Assert.Equal({MYLanguage.Str_SuccessfullySaved}, Messages.Skip(seen).ToArray())
+                                           End Sub)
+            Assert.Equal("Delta Structured Fund MYR", loaded)
+            Dim fund As DataRow = StoreRows("aaAAAFundSdf").Single(Function(r) Convert.ToString(r("qFundCode")) = "DDSF1")
+            Assert.Equal({"2 Jalan Delta", "MANAGE01", "CUST01", "N/A"}, {fund("Address"), fund("qManagerCode"), fund("qCPCode"), fund("AgentCode")}.Select(Function(v) Convert.ToString(v)).ToArray())
+            Dim copy As DataRow = StoreRows("aaAAAFundSdf").Single(Function(r) Convert.ToString(r("qFundCode")) = code)
+            Assert.Equal({"Delta Structured Fund II", "MYR", "N/A"}, {copy("FundName"), copy("FundCurrency"), copy("AgentCode")}.Select(Function(v) Convert.ToString(v)).ToArray())
+        Finally
+            ' The tables the save and the copy wrote to are put back as they were.
+            For i As Integer = 0 To touched.Length - 1
+                Dim live As DataTable = AppServer.Store.Table(touched(i))
+                live.Rows.Clear()
+                For Each column As DataColumn In live.Columns.Cast(Of DataColumn).Where(Function(c) Not before(i).Columns.Contains(c.ColumnName)).ToArray()
+                    live.Columns.Remove(column)
+                Next
+                For Each row As DataRow In before(i).Rows
+                    live.ImportRow(row)
+                Next
+                live.AcceptChanges()
+            Next
+        End Try
     End Sub
 
     <Fact>
@@ -545,7 +610,7 @@ Public Class ScreensOfPiece3Tests
     End Sub
 
     <Fact>
-    Public Sub TransactionProcessRunsOnlyTheUploadsTicked()
+    Public Sub TransactionProcessRunsOnlyTheUploadsTickedAndListsTheExternalManagers()
         SignIn()
         Dim oUC As New UcRPTranProcess
         OpenTabCheckingLoad(oUC, "Transaction Processing", Sub()
@@ -568,6 +633,13 @@ Public Class ScreensOfPiece3Tests
                                                Assert.StartsWith("CSH: ", lines(0))
                                                Assert.StartsWith("BND: ", lines(1))
                                                Assert.EndsWith("of cycle 0.", lines(1))
+                                               ' External lists the external managers, each with whether its file is there (the
+                                               ' company stores its file names without a date).
+                                               Find(Of ComboBoxEdit)(oUC, "CmbIntExt").SelectedIndex = 1
+                                               Dim managers As DataTable = CType(Find(Of GridControl)(oUC, "GridTranExt").DataSource, DataTable)
+                                               Assert.DoesNotContain(Messages, Function(m) m.Contains("Boolean"))
+                                               Assert.Equal("No", Convert.ToString(managers.Select("qManagerCode = 'MANAGE02'")(0)("FileExist")))
+                                               Assert.Equal(1, managers.Select("qManagerCode = 'MANAGE01'").Length)
                                            End Sub)
     End Sub
 

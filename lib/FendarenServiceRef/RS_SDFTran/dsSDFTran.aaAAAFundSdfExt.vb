@@ -6,7 +6,7 @@ Namespace RS_SDFTran
             Inherits FendarenDataTable(Of aaAAAFundSdfExtRow)
 
             Public Sub New()
-                MyBase.New("aaAAAFundSdfExt", "AccountCAT", GetType(String), "AccountRegDate", GetType(DateTime), "IndividualInstitutionRank", GetType(String), "DistributionChannel", GetType(String), "WholesaleFlag", GetType(Boolean), "DormantAlert", GetType(String), "NetWorthMillion", GetType(String), "TimeHorizon", GetType(String), "RiskAppetite", GetType(String), "Cashflow", GetType(String), "EPFFlag", GetType(Boolean), "EPFInvestmentCode", GetType(String), "WrapFlag", GetType(Boolean), "WrapFee", GetType(Decimal), "PRSFlag", GetType(Boolean), "PRSMainFund", GetType(String), "PPAAccountNo", GetType(String), "DiscretionaryFlag", GetType(Int32), "CommissionCat", GetType(String), "ForceSell", GetType(Boolean), "TIN", GetType(String), "SSTNo", GetType(String), "RegistrationNo", GetType(String), "MSICCode", GetType(String), "ClassficationCode", GetType(String), "TaxType", GetType(String), "IdentityType", GetType(String), "EinvoiceFlag", GetType(Int32), "AuthorizationToSign", GetType(String), "qFundCode", GetType(String))
+                MyBase.New("aaAAAFundSdfExt", "AccountCAT", GetType(String), "AccountRegDate", GetType(DateTime), "IndividualInstitutionRank", GetType(String), "DistributionChannel", GetType(String), "WholesaleFlag", GetType(Boolean), "DormantAlert", GetType(String), "NetWorthMillion", GetType(String), "TimeHorizon", GetType(String), "RiskAppetite", GetType(String), "Cashflow", GetType(String), "EPFFlag", GetType(Boolean), "EPFInvestmentCode", GetType(String), "WrapFlag", GetType(Boolean), "WrapFee", GetType(String), "PRSFlag", GetType(Boolean), "PRSMainFund", GetType(String), "PPAAccountNo", GetType(String), "DiscretionaryFlag", GetType(Int32), "CommissionCat", GetType(String), "ForceSell", GetType(Boolean), "TIN", GetType(String), "SSTNo", GetType(String), "RegistrationNo", GetType(String), "MSICCode", GetType(String), "ClassficationCode", GetType(String), "TaxType", GetType(String), "IdentityType", GetType(String), "EinvoiceFlag", GetType(Int32), "AuthorizationToSign", GetType(String), "qFundCode", GetType(String))
             End Sub
 
             Public Function NewaaAAAFundSdfExtRow() As aaAAAFundSdfExtRow
@@ -264,11 +264,11 @@ Namespace RS_SDFTran
                 End Set
             End Property
 
-            Public Property WrapFee As Decimal
+            Public Property WrapFee As String
                 Get
-                    Return GetValue(Of Decimal)("WrapFee")
+                    Return GetValue(Of String)("WrapFee")
                 End Get
-                Set(ByVal value As Decimal)
+                Set(ByVal value As String)
                     Me("WrapFee") = value
                 End Set
             End Property
