@@ -122,6 +122,7 @@ Public Class ScreensOfPiece7Tests
         Dim _uc As New ObreRo.UcRPUnderlyingUpload
         Dim listed As DataTable = Nothing
         OpenTab(_uc, "Underlying Monthly Upload", Sub() listed = CType(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridSource").DataSource, DataTable))
+        IO.File.Delete("/tmp/ObreRoUnderlying/EXTMGR7.xls")
         Assert.Empty(Messages)
         Assert.Equal("Yes", CStr(listed.Select("qManagerCode = 'EXTMGR7'")(0)("FileExist")))
         Assert.Equal("No", CStr(listed.Select("qManagerCode = 'MANAGE01'")(0)("FileExist")))
