@@ -39,12 +39,12 @@ Public Module Store
     ''' <summary>
     ''' Gives each fund row every column that a fund the wizard saves carries (RS_SDFTran's aaAAAFundSdf),
     ''' as the wizard and the fund list read them: where the sample row holds none, the wizard's value for
-    ''' none (N/A for an agent, 1 Jan 3000 for a date), cycle 0, else empty text, 0 or false.
+    ''' none (N/A for an agent or mirror fund, 1 Jan 3000 for a date), cycle 0, else empty text, 0 or false.
     ''' </summary>
     Private Sub CompleteFunds(ByVal data As DataSet)
         If Not data.Tables.Contains("aaAAAFundSdf") Then Return
         Dim funds As DataTable = data.Tables("aaAAAFundSdf")
-        Dim none As New Dictionary(Of String, Object) From {{"AgentCode", "N/A"}, {"LicenseAgent", "N/A"}, {"FundCycle", "0"}}
+        Dim none As New Dictionary(Of String, Object) From {{"AgentCode", "N/A"}, {"LicenseAgent", "N/A"}, {"MirrorMstFund", "N/A"}, {"FundCycle", "0"}}
         For Each column As DataColumn In New FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAAFundSdfDataTable().Columns
             If Not none.ContainsKey(column.ColumnName) Then none(column.ColumnName) = If(column.DataType Is GetType(String), "", If(column.DataType Is GetType(Date), New Date(3000, 1, 1), If(column.DataType Is GetType(Boolean), CObj(False), 0)))
             If Not funds.Columns.Contains(column.ColumnName) Then funds.Columns.Add(column.ColumnName, GetType(String))

@@ -147,9 +147,8 @@ Public Class ScreensOfPiece3Tests
         Assert.Equal("4", Setting("PriceDecimalPlaces"))
     End Sub
 
-    ' DDSF1 is stored with its code, company, names, currency and prefix only: Duplicate copies it with no
-    ' agent (N/A, as the wizard keeps none); its wizard opens on what it holds and, with the fields the
-    ' wizard requires filled in, saves it.
+    ' DDSF1 is stored as the wizard saves a fund, with no agent: Duplicate copies it with none (N/A); its
+    ' wizard opens on what it holds and, with only its description changed, saves it.
     <Fact>
     Public Sub PortfolioFundListListsEditsAndDuplicatesTheFundsAndRefusesToDeleteOne()
         SignIn()
@@ -187,15 +186,7 @@ Public Class ScreensOfPiece3Tests
 
                                                WhenShown(Of FormFundWizard)(Sub(f)
                                                                                 loaded = Find(Of TextEdit)(f, "txtFundName").Text & " " & Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbCurCode").EditValue.ToString()
-                                                                                Dim required As New Dictionary(Of String, String) From {{"CmbCshInvType", "AFS"}, {"CmbInvType", "AFS"}, {"CmbEqtInvType", "AFS"}, {"CmbBndInvType", "AFS"},
-                                                                                    {"CmbFundStrategy", "INCOME"}, {"CmbFundType", "PM"}, {"CmbFundCDSAccount", "CDSACC01"}, {"CmbFundCustodian", "CUST01"}, {"CmbFundManager", "MANAGE01"},
-                                                                                    {"CmbForignLiquidityCurrency", "USD"}, {"CmbPaymentEntityFor", "PE1"}, {"CmbPaymentEntityLoc", "PE1"}, {"cmbFundCountry", "MY"}, {"CmbBndTranMethod", "WAC"},
-                                                                                    {"CmbPricingCur", "MYR"}, {"CmbIndexBenchMark", "INDEXB01"}, {"CmbCashCPGroup", "CSHCPG01"}, {"CmbDEVSource", "1"}, {"CmbEQTSource", "1"}, {"CmbBNDSource", "1"},
-                                                                                    {"txtRiskFactor", "1"}, {"txtMaxPriceFall", "10"}, {"txtMaxPriceRise", "10"}, {"txtUPCapSettLef", "2"}, {"txtExternalBankAccNo", "DD1-EXT-01"}, {"txtAddress", "2 Jalan Delta"}}
-                                                                                For Each field In required
-                                                                                    Dim edit As Control = AllControls(f).First(Function(c) c.Name = field.Key)
-                                                                                    If TypeOf edit Is FendarenControls.FendarenLookUpEdit Then CType(edit, FendarenControls.FendarenLookUpEdit).SetMyValue(field.Value) Else CType(edit, BaseEdit).EditValue = field.Value
-                                                                                Next
+                                                                                Find(Of TextEdit)(f, "txtFundDescription").Text = "Delta Structured Fund, restructured"
                                                                                 Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "Wizard")
                                                                                 Do While wizard.SelectedPageIndex < wizard.Pages.Count - 1
                                                                                     Dim page As Integer = wizard.SelectedPageIndex
@@ -211,7 +202,7 @@ Public Class ScreensOfPiece3Tests
                                            End Sub)
             Assert.Equal("Delta Structured Fund MYR", loaded)
             Dim fund As DataRow = StoreRows("aaAAAFundSdf").Single(Function(r) Convert.ToString(r("qFundCode")) = "DDSF1")
-            Assert.Equal({"2 Jalan Delta", "MANAGE01", "CUST01", "N/A"}, {fund("Address"), fund("qManagerCode"), fund("qCPCode"), fund("AgentCode")}.Select(Function(v) Convert.ToString(v)).ToArray())
+            Assert.Equal({"Delta Structured Fund, restructured", "MANAGE03", "CDSACC06", "N/A"}, {fund("FundDesc"), fund("qManagerCode"), fund("qCDSAcc"), fund("AgentCode")}.Select(Function(v) Convert.ToString(v)).ToArray())
             Dim copy As DataRow = StoreRows("aaAAAFundSdf").Single(Function(r) Convert.ToString(r("qFundCode")) = code)
             Assert.Equal({"Delta Structured Fund II", "MYR", "N/A"}, {copy("FundName"), copy("FundCurrency"), copy("AgentCode")}.Select(Function(v) Convert.ToString(v)).ToArray())
         Finally

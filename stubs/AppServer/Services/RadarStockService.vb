@@ -432,7 +432,7 @@ Namespace Services
 
         ' The active funds of the managers (mode F), fund groups (FG) or strategies (S) named in a
         ' list of quoted codes such as 'MANAGE01', 'MANAGE02'; where no stored strategy is named,
-        ' every fund that follows a strategy.
+        ' every fund that follows a strategy (one other than N/A, the strategy of a fund that follows none).
         Private Function FundsOf(ByVal mode As String, ByVal codeList As String) As DataRow()
             Dim codes As String() = If(codeList, "").Split(","c).Select(Function(c) c.Trim().Trim("'"c).Trim()).Where(Function(c) c <> "").ToArray()
             Dim funds As IEnumerable(Of DataRow) = Table("aaAAAFundSdf").Select().Where(Function(f) Num(f("Inactive")) = 0)
@@ -444,7 +444,7 @@ Namespace Services
                     Return funds.Where(Function(f) assigned.Contains(Text(f("qFundCode")), StringComparer.OrdinalIgnoreCase)).ToArray()
                 Case Else
                     Dim strategies As String() = codes.Where(Function(c) Find("qStrategyCode", "aaAAAStrategySdf", "qStrategyCode", c) IsNot Nothing).ToArray()
-                    Return funds.Where(Function(f) Text(f("qStrategyCode")) <> "" AndAlso (strategies.Length = 0 OrElse strategies.Contains(Text(f("qStrategyCode")), StringComparer.OrdinalIgnoreCase))).ToArray()
+                    Return funds.Where(Function(f) Text(f("qStrategyCode")) <> "" AndAlso Text(f("qStrategyCode")) <> "N/A" AndAlso (strategies.Length = 0 OrElse strategies.Contains(Text(f("qStrategyCode")), StringComparer.OrdinalIgnoreCase))).ToArray()
             End Select
         End Function
 
