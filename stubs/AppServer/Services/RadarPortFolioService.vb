@@ -556,9 +556,11 @@ Namespace Services
             For Each name As String In {"qFundCode", "qStockCode", "qTrnCode", "qMasterID", "ParcelID", "Remarks", "ValCode", "FloatIndex", "SecFloatIndex", "Veto", "VetoErr"}
                 If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(String)).DefaultValue = ""
             Next
-            For Each row As DataRow In dt.Select("qMasterID IS NULL OR qMasterID = ''")
-                If dt.Columns.Contains("MasterBuyID") Then row("qMasterID") = row("MasterBuyID")
-            Next
+            If dt.Columns.Contains("MasterBuyID") Then
+                For Each row As DataRow In dt.Select("qMasterID IS NULL OR qMasterID = ''")
+                    row("qMasterID") = row("MasterBuyID")
+                Next
+            End If
             For Each name As String In {"UnitFaceValue", "CummFV", "TranPrice", "FixedRate", "FloatRate", "WSProfit", "WSPrice", "MarketValue", "ExchgRateSF", "FXExchgRate", "SCGrossProceed", "SCNetProceed", "SecondPrincipal", "SwapNetProceed", "VAT", "NAV", "MaxLimit", "MaxLimitAdj", "Threshold", "ExchangeRate", "Frequency", "DayCountBasis"}
                 If Not dt.Columns.Contains(name) Then dt.Columns.Add(name, GetType(Double)).DefaultValue = 0
             Next
