@@ -399,6 +399,8 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal("Nestle (Malaysia) Berhad", CStr(renamed("StockName")))
         Assert.Equal("Food and beverage maker", CStr(renamed("Description")))
         Assert.Single(AppServer.Store.Table("aaAAAPriceSdf").Select("qStockCode = '4707N'"))
+        ' The sample stock gets its code, name and description back, as the other tests read them.
+        Assert.Equal(1, FendarenServiceRef.FendarenServices.RadarPortFolioService.UpdateStockCode("4707N", "4707", "admin", "Nestle Malaysia Berhad", "Food and beverage maker"))
     End Sub
 
     <Fact>
