@@ -143,7 +143,7 @@ Public Class ScreensOfPiece4Tests
         Assert.Single(saved)
         Assert.Equal(4.3, CDbl(saved(0)("SellRate")))
         Assert.Equal("admin", CStr(saved(0)("KeyInBy")))
-        ' The rate goes again: left, it is the latest USD rate of the later tests' dates.
+        ' The saved rate is removed: left, it would be the latest USD rate on the later tests' dates.
         Assert.Equal(1, AppServer.Store.Delete("aaAAACurrencyRateSdf", "qCommodityCurrID", "USD", "qPriceCurrID", "MYR", "CurrencyDate", saved(0)("CurrencyDate")))
     End Sub
 
