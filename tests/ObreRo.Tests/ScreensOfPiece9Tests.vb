@@ -20,7 +20,7 @@ Public Class ScreensOfPiece9Tests
         Dim oUC As New ObreRo.UcUTFStockPrice
         Dim valueDate As Date = UniqueDate()
         Dim listed As DataTable = Nothing, fundHouseRows As List(Of String) = Nothing
-        Dim savedCodes As New List(Of String)
+        Dim savedCodes As New List(Of String), listedFH5R As List(Of String) = Nothing, enquiryFH5 As List(Of String) = Nothing
         OpenTab(oUC, "UTF Stock Price", Sub()
                                             Find(Of DateEdit)(oUC, "dtpValueDate").EditValue = valueDate
                                             ' A new row needs a fund house.
@@ -45,7 +45,19 @@ Public Class ScreensOfPiece9Tests
                                             Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbIFundHouse").SetMyValue("FH5")
                                             Press(oUC, "btnNew")
                                             fundHouseRows.AddRange(ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice"), "qStockCode").OrderBy(Function(c) c))
+                                            ' Listed for one fund house, the prices of its UTFs only; the Enquiry, those of the dates asked too.
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbIFundHouse").SetMyValue("FH5R")
+                                            Press(oUC, "btnSearch")
+                                            listedFH5R = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice"), "qStockCode")
+                                            Find(Of RadioGroup)(oUC, "RGMode").SelectedIndex = 1
+                                            Find(Of DateEdit)(oUC, "dtpStartDate").EditValue = valueDate
+                                            Find(Of DateEdit)(oUC, "dtpEndDate").EditValue = valueDate
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "cmbFundHouse").SetMyValue("FH5")
+                                            Press(oUC, "btnSearch")
+                                            enquiryFH5 = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gcFundPrice"), "qStockCode").OrderBy(Function(c) c).ToList()
                                         End Sub)
+        Assert.Equal({"UTF5RET"}, listedFH5R.ToArray())
+        Assert.Equal({"UTF5GRW", "UTF5INC", "UTF5MMF"}, enquiryFH5.ToArray())
         Assert.DoesNotContain("No Stock Code can be found.", Messages)
         Assert.Equal({"UTF001", "UTF002", "UTF5GRW", "UTF5INC", "UTF5MMF"}, fundHouseRows.ToArray())
         Assert.Contains("Saved!", Messages)

@@ -373,12 +373,12 @@ Namespace Services
         End Function
 
         Public Function GetStockPriceView(ByVal ValueDate As Date, ByVal LastValueDate As Date, ByVal StockCodeI As String, ByVal FundHouse As String) As DsProUTFFo.sp_UTFGetStockPriceDataTable Implements IRadarUTFService.GetStockPriceView
-            ' The prices stored for the value date (stock code as a pattern, %% for all), each with the
-            ' prices of the same stock on the last value date in its Last* columns.
+            ' The prices stored for the value date of the fund house's UTFs (stock code and fund house as
+            ' patterns, %% for all), each with the prices of the same stock on the last value date in its Last* columns.
             Dim result As New DsProUTFFo.sp_UTFGetStockPriceDataTable
             Dim name As String = result.TableName
             result.TableName = "BoUTFUnitPricesTrn"
-            FilteredBetween(result, "ValueDate", ValueDate, ValueDate, "qStockCode", StockCodeI)
+            OfFundHouse(FilteredBetween(result, "ValueDate", ValueDate, ValueDate, "qStockCode", StockCodeI), FundHouse)
             result.TableName = name
             For Each row As DataRow In result.Rows
                 Dim last As DsProUTFFo.BoUTFUnitPricesTrnDataTable = FilteredBetween(New DsProUTFFo.BoUTFUnitPricesTrnDataTable, "ValueDate", LastValueDate, LastValueDate, "qStockCode", row("qStockCode"))
@@ -396,7 +396,19 @@ Namespace Services
         End Function
 
         Public Function GetUnitPricesTrnbyStockValuedateRange(ByVal StockCode As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal FundHouse As String) As DsProUTFFo.BoUTFUnitPricesTrnDataTable Implements IRadarUTFService.GetUnitPricesTrnbyStockValuedateRange
-            Return Filtered(New DsProUTFFo.BoUTFUnitPricesTrnDataTable, "qStockCode", StockCode)
+            ' The prices stored from the start to the end date of the fund house's UTFs (stock code and fund house as patterns, %% for all).
+            Return OfFundHouse(FilteredBetween(New DsProUTFFo.BoUTFUnitPricesTrnDataTable, "ValueDate", StartDate, EndDate, "qStockCode", StockCode), FundHouse)
+        End Function
+
+        ''' <summary>The prices of the UTFs of the fund house (aaUTFSecurityPdf.qCPCode, a pattern, %% for all), kept
+        ''' under each UTF's link code (qUTFLink) as UTF Price's New makes them; the other prices are taken out.</summary>
+        Private Shared Function OfFundHouse(Of T As DataTable)(ByVal prices As T, ByVal FundHouse As String) As T
+            Dim utfs As New HashSet(Of String)(Filtered(New DsProUTFFo.aaUTFSecurityPdfDataTable, "qCPCode", FundHouse).Rows.Cast(Of DataRow).Select(Function(u) If(Text(u("qUTFLink")), "").Trim()), StringComparer.OrdinalIgnoreCase)
+            For Each price As DataRow In prices.Select().Where(Function(r) Not utfs.Contains(If(Text(r("qStockCode")), "").Trim()))
+                prices.Rows.Remove(price)
+            Next
+            prices.AcceptChanges()
+            Return prices
         End Function
 
         Public Function GetUnitRounding(ByVal FundCode As String) As Integer Implements IRadarUTFService.GetUnitRounding
