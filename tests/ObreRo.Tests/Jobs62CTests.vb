@@ -61,24 +61,46 @@ Public Class Jobs62CTests
 
     ' UTF > Income Distribution Event, daily distribution: the UTF chosen is reinvested on its open unit
     ' pricing date (UTF001: 5 January 2026); View lists the UTF's daily distributions of the ex-dates
-    ' chosen (UTF001 from 2 to 3 January 2026: FUND01's and FUND02's, not FUND03's of the 4th).
+    ' chosen (UTF001 from 2 to 3 January 2026: FUND01's and FUND02's, not FUND03's of the 4th). Both
+    ' saved are booked for their holders, reinvested (neither takes cash) at UTF001's buy price up to
+    ' that date (3.00, of the 4th), and are not offered again.
     <Fact>
-    Public Sub DailyIncomeDistributionListsTheUtfsDistributionsOfTheExDatesChosen()
+    Public Sub DailyIncomeDistributionListsTheUtfsDistributionsOfTheExDatesChosenAndBooksThoseSavedOnce()
         SignIn()
         Dim uc As New UcUTFHomeIncomeDistEvent
-        Dim listed As List(Of String) = Nothing, reinvestDate As Object = Nothing
+        Dim listed As List(Of String) = Nothing, reinvestDate As Object = Nothing, listedAgain As List(Of String) = Nothing
+        Dim pending As DataTable = AppServer.Store.Table("sp_tmpUTFDailyIncomeDistTrnGetData").Copy()
+        Dim view = Sub()
+                       Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbDailyStockCode").SetMyValue("UTF001")
+                       Find(Of DateEdit)(uc, "dtpDailyExDateFrom").EditValue = New Date(2026, 1, 2)
+                       Find(Of DateEdit)(uc, "dtpDailyExDateTo").EditValue = New Date(2026, 1, 3)
+                       Press(uc, "btnDailyView")
+                   End Sub
         OpenTab(uc, "Income Distribution Event", Sub()
                                                      uc.xtcEvent.SelectedTabPage = uc.xtpDailyDistEvent
-                                                     Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbDailyStockCode").SetMyValue("UTF001")
+                                                     view()
                                                      reinvestDate = Find(Of DateEdit)(uc, "dtpDailyReinvestDate").EditValue
-                                                     Find(Of DateEdit)(uc, "dtpDailyExDateFrom").EditValue = New Date(2026, 1, 2)
-                                                     Find(Of DateEdit)(uc, "dtpDailyExDateTo").EditValue = New Date(2026, 1, 3)
-                                                     Press(uc, "btnDailyView")
                                                      listed = ListedIn(Find(Of GridControl)(uc, "gcDailyIncDist"), "qFundCode")
+                                                     Dim gv = ViewOf(uc, "gcDailyIncDist")
+                                                     gv.SetRowCellValue(0, gv.Columns("Select"), True)
+                                                     gv.SetRowCellValue(1, gv.Columns("Select"), True)
+                                                     Press(uc, "btnDailySave")
+                                                     view()
+                                                     listedAgain = ListedIn(Find(Of GridControl)(uc, "gcDailyIncDist"), "qFundCode")
                                                  End Sub)
+        Dim amount = Function(r As DataRow, c As String) CDec(r(c)).ToString("0.##", Globalization.CultureInfo.InvariantCulture)
+        Dim booked As String() = AppServer.Store.Table("BoAAAPositionTrn").Select("Remarks = 'Daily income distribution'", "qFundCode").Select(Function(r) String.Join(" ", r("qFundCode"), r("qTrnCode"), CDate(r("TradeDate")).ToString("yyyy-MM-dd"), CDate(r("AccDate")).ToString("yyyy-MM-dd"),
+                                                                                                                                                                 amount(r, "CummFV"), amount(r, "UnitFaceValue"), amount(r, "TranPrice"), amount(r, "SCGrossProceed"), amount(r, "SCNetProceed"))).ToArray()
+        ' Clean-up: the distributions booked are taken back and the daily distributions stored again.
+        AppServer.Store.Delete("BoAAAPositionTrn", "Remarks", "Daily income distribution")
+        AppServer.Store.Table("sp_tmpUTFDailyIncomeDistTrnGetData").Clear()
+        AppServer.Store.Table("sp_tmpUTFDailyIncomeDistTrnGetData").Merge(pending)
         Assert.DoesNotContain("Zero or Multiple CloseFlag N.", Messages)
         Assert.Equal(New Date(2026, 1, 5), CDate(reinvestDate))
         Assert.Equal({"FUND01", "FUND02"}, listed.ToArray())
+        Assert.Contains("Save Success!", Messages)
+        Assert.Equal({"FUND01 DR 2026-01-02 2026-01-05 10000 4 3 13.5 12", "FUND02 DR 2026-01-03 2026-01-05 20000 8 3 27 24"}, booked)
+        Assert.Empty(listedAgain)
     End Sub
 
     ' AGENCY > Agent, attribute entry (as the agent screen opens it for a status): an attribute code

@@ -632,9 +632,36 @@ Namespace Services
             Return True
         End Function
 
+        ''' <summary>
+        ''' Each daily distribution ticked (a holder's: fund, UTF, ex-date, units held and amounts as the screen
+        ''' sends them) is booked as GenerateIncomeDist books an event's, on the reinvestment date sent: a holder
+        ''' whose method (the row's, else the fund's aaUTFIncomeDistMethodSdf) is cash (C) is paid (DI); any
+        ''' other reinvests the net amount (DR) at the UTF's buy price on that date (its latest price stored up
+        ''' to it), in units rounded as its fund rounds them. A distribution booked leaves the daily
+        ''' distributions that GetDailyIncomeDistribution lists. Msg tells what was booked.
+        ''' </summary>
         Public Function SaveDailyIncomeDist(ByVal WorkByUser As DataTable, ByVal DailyExDateFrom As Date, ByVal DailyExDateTo As Date, ByVal DailyReinvestDate As Date, ByVal NO As String, ByRef Msg As String) As Boolean Implements IRadarUTFService.SaveDailyIncomeDist
-            Save(WorkByUser)
-            Msg = ""
+            Dim count As Integer = 0, reinvested As Decimal = 0
+            For Each dist As DataRow In WorkByUser.Rows
+                Dim fund As String = Text(dist("qFundCode")), stock As String = Text(dist("qStockCode"))
+                Dim exDate As Date = CDate(dist("ExDate"))
+                Dim method As String = If(Text(dist("DistMethod")), "")
+                If method = "" Then method = If(GetIncomeDistMethodByFundByStock(fund, stock).Rows.Cast(Of DataRow).Select(Function(m) Text(m("DistMethod"))).FirstOrDefault(), "")
+                Dim cash As Boolean = method = "C"
+                Dim prices As DataRow() = FilteredBetween(New DsProUTFFo.BoUTFUnitPricesTrnDataTable, "ValueDate", Date.MinValue, DailyReinvestDate, "qStockCode", stock).Select("", "ValueDate DESC")
+                Dim price As Decimal = If(prices.Length = 0, 0D, CDec(Num(prices(0)("BuyPrice"))))
+                Dim gross As Decimal = CDec(Num(dist("TotalDistribution")))
+                Dim net As Decimal = CDec(Num(dist("NetDistAmount")))
+                Dim newUnits As Decimal = If(cash OrElse price = 0, 0D, Math.Round(net / price, GetUnitRounding(fund), MidpointRounding.AwayFromZero))
+                Dim held As DataRow = HoldingsOn(exDate, "qFundCode", fund, "qStockCode", stock).FirstOrDefault()
+                Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("UDT"), "qMasterID", If(held Is Nothing, "", held("qMasterID")), "qFundCode", fund, "qStockCode", stock, "qProductType", "UTF", "qTrnCode", If(cash, "DI", "DR"),
+                       "TradeDate", exDate, "AccDate", DailyReinvestDate, "PayDate", DailyReinvestDate, "CummFV", dist("Units"), "UnitFaceValue", newUnits,
+                       "TranPrice", If(cash, 0D, price), "SCGrossProceed", gross, "SCNetProceed", net, "TranIncome", gross, "TranExpenses", gross - net, "Remarks", "Daily income distribution")
+                Delete("sp_tmpUTFDailyIncomeDistTrnGetData", "qFundCode", fund, "qStockCode", stock, "ExDate", exDate)
+                count += 1
+                reinvested += newUnits
+            Next
+            Msg = count & " daily distribution(s) booked, " & reinvested & " unit(s) reinvested"
             Return True
         End Function
 
