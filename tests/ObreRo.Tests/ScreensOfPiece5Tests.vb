@@ -470,15 +470,19 @@ Public Class ScreensOfPiece5Tests
     ' CASH > Cash Projection Listing: Load Cash Flow lists the cash flows falling on the date chosen, of every
     ' fund when the fund is left blank, and only the chosen fund's otherwise: the fund's cash deals (as Cash
     ' Deal Entry keeps them) placed or maturing that day, with their transaction code, type and amount in the
-    ' fund's currency (a dollar deal of a ringgit fund at the fund currency's rate to the dollar, 0.8).
+    ' fund's currency (a dollar deal of a ringgit fund at the fund currency's rate to the dollar, 0.8); a deal
+    ' saved before its maturity keeps no interest yet and matures with the interest worked out as Cash Deal Entry
+    ' shows it (300,000 at 3.5% for 27 days of a 365-day year: 776.71).
     <Fact>
     Public Sub CashProjectionListingListsAllFundsOrTheChosenOne()
         SignIn()
-        Dim ids As String() = {"J69L" & Guid.NewGuid().ToString("N").Substring(0, 6), "J69L" & Guid.NewGuid().ToString("N").Substring(0, 6)}
+        Dim ids As String() = Enumerable.Range(0, 3).Select(Function(i) "J69L" & Guid.NewGuid().ToString("N").Substring(0, 6)).ToArray()
         AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", ids(0), "qTrnCode", "FP", "qFundCode", "FUND01", "qStockCode", "FDP*MYR*CPP5", "qCPCode", "CPP5", "SettCurrency", "MYR",
                                "TradeDate", New Date(2031, 3, 3), "MaturityDate", New Date(2031, 4, 3), "UnitFaceValue", 1000, "Interest", 10)
         AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", ids(1), "qTrnCode", "FP", "qFundCode", "FUND02", "qStockCode", "FDP*USD*B01", "qCPCode", "BRK01", "SettCurrency", "USD",
                                "TradeDate", New Date(2031, 2, 4), "MaturityDate", New Date(2031, 3, 4), "UnitFaceValue", 800, "Interest", 4)
+        AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", ids(2), "qTrnCode", "FP", "qFundCode", "FUND02", "qStockCode", "FDP*MYR*CPP5", "qCPCode", "CPP5", "SettCurrency", "MYR",
+                               "TradeDate", New Date(2031, 2, 5), "MaturityDate", New Date(2031, 3, 4), "TranYTM", 0.035, "UnitFaceValue", 300000, "Interest", 0)
         Dim UC As New UCRCCashFlowProjection
         Dim ofAll As String() = Nothing, ofFund As String() = Nothing
         Try
@@ -503,7 +507,7 @@ Public Class ScreensOfPiece5Tests
             Next
         End Try
         Assert.Equal({"FUND01 " & ids(0) & " FP Settlement MYR -1000.00"}, ofAll)
-        Assert.Equal({"FUND02 " & ids(1) & " FP Maturity USD 1005.00"}, ofFund)
+        Assert.Equal({"FUND02 " & ids(1) & " FP Maturity USD 1005.00", "FUND02 " & ids(2) & " FP Maturity MYR 300776.71"}, ofFund)
         Assert.Empty(Messages)
     End Sub
 

@@ -73,6 +73,23 @@ Namespace Services
                 If column.ColumnName.EndsWith("Date") Then column.DataType = GetType(Date)
             Next
             FilteredBetween(result, "MaturityDate", LazBizDate.AddDays(1), BizDate2, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc)
+            ' The placements Cash Deal Entry saved (its cash events FP and RP, not reversed) that mature in the same window too,
+            ' each its own holding, not settled, with its institution's issuer group, its fund's cash buffer setting and its
+            ' interest to maturity.
+            For Each deal As DataRow In Table("BoCshEventTrn").Select()
+                If Not {"FP", "RP"}.Contains(Text(deal("qTrnCode"))) OrElse Reversed(deal) OrElse Not InRange(deal, "MaturityDate", LazBizDate.AddDays(1), BizDate2) OrElse
+                   Not Matches(deal, {"SettCurrency", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc}) Then Continue For
+                Dim values As Object() = {"qEventTrxID", deal("qEventTrxID"), "qMasterID", deal("qEventTrxID"), "qFundCode", deal("qFundCode"), "qCurrencyCode", deal("SettCurrency"), "qCPCode", deal("qCPCode"),
+                    "qBankAccNo", deal("qBankAccNo"), "qStockCode", deal("qStockCode"), "qIssuerGrpCode", Desc("qIssuerGrpCode", "aaAAAIssuerSdf", "qIssuerCode", Desc("qIssuerCode", "aaCshCounterPartyPdf", "qCPCode", deal("qCPCode"))),
+                    "TradeDate", deal("TradeDate"), "MaturityDate", deal("MaturityDate"), "UnitFaceValue", deal("UnitFaceValue"), "TranIncome", RadarCashService.DealInterest(deal), "TranYTM", deal("TranYTM"), "SettFlag", 0,
+                    "CshTrnAccruedValuation", deal("CshTrnAccruedValuation"), "BufferAbsolute", Num(Desc("BufferAbsolute", "FoCshBufferSettingSdf", "qFundCode", deal("qFundCode"))),
+                    "BufferPercentage", Num(Desc("BufferPercentage", "FoCshBufferSettingSdf", "qFundCode", deal("qFundCode")))}
+                Dim placement As DataRow = result.NewRow()
+                For i As Integer = 0 To values.Length - 2 Step 2
+                    placement(CStr(values(i))) = ToType(values(i + 1), result.Columns(CStr(values(i))).DataType)
+                Next
+                result.Rows.Add(placement)
+            Next
             For Each row As DataRow In result.Rows
                 Dim fund As String = Text(row("qFundCode"))
                 Dim fill = Sub(column As String, value As Object)

@@ -160,8 +160,8 @@ Namespace Services
         ''' summary sends it: its fund look-up's text) from one date to the other; of the company's global currency (local, 0)
         ''' or of the others (foreign, 1) where that is asked. They are the fund's cash
         ''' deals (BoCshEventTrn, as Cash Deal Entry keeps them; not one reversed, nor a banker's acceptance's sale, HS): a deal
-        ''' pays its amount out on its trade date (Type Settlement) and takes it back with its interest on its maturity date
-        ''' (Type Maturity). Each flow carries its amount in the deal's currency (AmountSC, the summary's TotalSum) and in the
+        ''' pays its amount out on its trade date (Type Settlement) and takes it back with its interest (DealInterest) on its
+        ''' maturity date (Type Maturity). Each flow carries its amount in the deal's currency (AmountSC, the summary's TotalSum) and in the
         ''' fund's (AmountFC, at the fund currency's rate to the deal's on the day), its direction (Category Inflow or Outflow)
         ''' and the deal's ID, code and institution; a deal's flows keep no cash flow record of their own (qCshID).
         ''' </summary>
@@ -178,7 +178,7 @@ Namespace Services
                 If (AllOr(fundCode) IsNot Nothing AndAlso Not Same(fund, fundCode) AndAlso Not Same(Desc("FundName", "aaAAAFundSdf", "qFundCode", fund), fundCode)) OrElse Reversed(deal) OrElse Matches(deal, {"qTrnCode", "HS"}) OrElse
                    (foreignIndex.HasValue AndAlso Same(currency, globalCurrency) <> (foreignIndex.Value = 0)) Then Continue For
                 Dim amount As Decimal = CDec(Num(deal("UnitFaceValue")))
-                For Each leg As Tuple(Of String, String, Decimal) In {Tuple.Create("TradeDate", "Settlement", -amount), Tuple.Create("MaturityDate", "Maturity", amount + CDec(Num(deal("Interest"))))}
+                For Each leg As Tuple(Of String, String, Decimal) In {Tuple.Create("TradeDate", "Settlement", -amount), Tuple.Create("MaturityDate", "Maturity", amount + DealInterest(deal))}
                     If Not InRange(deal, leg.Item1, fromDate, toDate) Then Continue For
                     Dim day As Date = CDate(ToType(deal(leg.Item1), GetType(Date))).Date
                     Dim rate As Decimal = New UtilityService().GetExchangeRate(day, Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", fund), currency, 1, "F", 3)
@@ -200,6 +200,19 @@ Namespace Services
             Next
             flows.AcceptChanges()
             Return flows
+        End Function
+
+        ''' <summary>
+        ''' The interest a cash deal (as Cash Deal Entry keeps it) earns to its maturity: the interest stored with it where
+        ''' Cash Deal Entry stored one (it does once the deal has matured), else worked out as Cash Deal Entry shows it: its
+        ''' amount x rate x days from trade to maturity / the day basis of its security (aaCshSecurityPdf; 365 where none is
+        ''' stored), to the cent.
+        ''' </summary>
+        Friend Shared Function DealInterest(ByVal deal As DataRow) As Decimal
+            If Num(deal("Interest")) <> 0 Then Return CDec(Num(deal("Interest")))
+            Dim basis As Double = Num(Desc("Basis", "aaCshSecurityPdf", "qCshLink", deal("qStockCode")))
+            Dim days As Long = DateDiff(DateInterval.Day, CDate(ToType(deal("TradeDate"), GetType(Date))), CDate(ToType(deal("MaturityDate"), GetType(Date))))
+            Return CDec(Math.Round(Num(deal("UnitFaceValue")) * Num(deal("TranYTM")) * days / If(basis = 0, 365, basis), 2, MidpointRounding.AwayFromZero))
         End Function
 
         Public Function GetCashTrnListingByFundAndDate(ByVal szFundCode As String, ByVal Trad As Date) As DataTable Implements IRadarCashService.GetCashTrnListingByFundAndDate
