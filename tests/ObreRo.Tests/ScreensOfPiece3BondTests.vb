@@ -57,7 +57,9 @@ Public Class ScreensOfPiece3BondTests
     ' BOND > Bond WholeSale Transaction: a buy of MGS2030 takes its price while the grid's row has no fund
     ' yet (the row's rate reads as a number), refuses FUND03, whose agent AGT02 does not hold bonds,
     ' and takes a fund of the user's list into its grid (the fund's agent, AGT01, checked for bonds)
-    ' with the fund's limit, and says nothing.
+    ' with the fund's limit, and says nothing. FUND01's 6,000,000 at 99.5 (mark-up price 99.3), over that
+    ' limit, is saved on OK to the breach warning with no duplicate found, stored with a breach waiting in
+    ' Breach Approval; the same deal entered again is found a duplicate, and not saved on No.
     <Fact>
     Public Sub BondWholeSaleTransactionFromBondPageAlsoOffersEdit()
         SignIn()
@@ -65,15 +67,19 @@ Public Class ScreensOfPiece3BondTests
         UC.Flag = True
         Dim fundShown As String = Nothing, limit As Object = Nothing, messagesSeen As String() = Nothing
         Dim vetoed As String() = Nothing, vetoedFundLeft As String = Nothing
+        Dim saved As String() = Nothing, again As String() = Nothing
+        Dim stamp As String = "WS" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim trades As Func(Of DataRow()) = Function() AppServer.Store.Table("FoBndPositionTrn").Select().Where(Function(r) Convert.ToString(r("Remarks")) = stamp).ToArray()
         OpenTabCheckingLoad(UC, "Bond Transaction WholeSale Screen", Sub()
                                                          Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                          Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
                                                          Assert.False(Find(Of DateEdit)(UC, "dtpAccDate").Enabled)
                                                          mode.SelectedIndex = 1
                                                          mode.SelectedIndex = 0
+                                                         Dim leave As Action(Of Control) = Sub(c) GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
                                                          Dim stock As LookUpEdit = Find(Of LookUpEdit)(UC, "cmbBndStock")
                                                          stock.EditValue = "MGS2030"
-                                                         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(stock, {EventArgs.Empty})
+                                                         leave(stock)
                                                          Messages.Clear()
                                                          Find(Of CalcEdit)(UC, "CalcPrice").Value = 99.5D
                                                          Dim view = ViewOf(UC, "gcBondPurchase")
@@ -86,13 +92,53 @@ Public Class ScreensOfPiece3BondTests
                                                          fundShown = view.GetRowCellDisplayText(0, "qFundCode")
                                                          limit = view.GetRowCellValue(0, "MaxLimit")
                                                          messagesSeen = Messages.ToArray()
+                                                         Dim deal = Sub(answer As DialogResult)
+                                                                        mode.SelectedIndex = 1
+                                                                        mode.SelectedIndex = 0
+                                                                        stock.EditValue = "MGS2030"
+                                                                        leave(stock)
+                                                                        Dim face As TextEdit = Find(Of TextEdit)(UC, "TxtTotalFaceValue")
+                                                                        face.Text = "6000000"
+                                                                        leave(face)
+                                                                        Dim markUp As CalcEdit = Find(Of CalcEdit)(UC, "calcPriceCalc")
+                                                                        markUp.Value = 99.3D
+                                                                        leave(markUp)
+                                                                        Find(Of CalcEdit)(UC, "CalcPrice").Value = 99.5D
+                                                                        Find(Of LookUpEdit)(UC, "cmbCounterParty").EditValue = "BRK01"
+                                                                        Find(Of MemoEdit)(UC, "MmEditRemark").Text = stamp
+                                                                        Dim rows = ViewOf(UC, "gcBondPurchase")
+                                                                        rows.FocusedRowHandle = 0
+                                                                        rows.SetRowCellValue(0, "qFundCode", "FUND01")
+                                                                        rows.SetRowCellValue(0, "AllocateUnit", 6000000D)
+                                                                        Messages.Clear()
+                                                                        Answers.Enqueue(answer)
+                                                                        Press(UC, "btnBondSave")
+                                                                    End Sub
+                                                         deal(DialogResult.OK)
+                                                         saved = Messages.ToArray()
+                                                         deal(DialogResult.No)
+                                                         again = Messages.ToArray()
                                                      End Sub)
-        ' (the screen's totals over the refused row's empty cells then end in its own error handling)
-        Assert.Equal("The Agent: AGT02 is not allowed to buy bond", vetoed.First())
-        Assert.Equal("", vetoedFundLeft)
-        Assert.Empty(messagesSeen)
-        Assert.Equal("FUND01", fundShown)
-        Assert.Equal(5000000D, CDec(limit))
+        Try
+            ' (the screen's totals over the refused row's empty cells then end in its own error handling)
+            Assert.Equal("The Agent: AGT02 is not allowed to buy bond", vetoed.First())
+            Assert.Equal("", vetoedFundLeft)
+            Assert.Empty(messagesSeen)
+            Assert.Equal("FUND01", fundShown)
+            Assert.Equal(5000000D, CDec(limit))
+            Assert.Equal({MYLanguage.Str_TrnBreachContinue, "1 record(s) uploaded."}, saved)
+            Assert.StartsWith("Duplicate Trade Detected", Assert.Single(again))
+            Dim trade As DataRow = Assert.Single(trades())
+            Assert.Equal("FUND01/MGS2030/6000000/99.5/99.3/BRK01/AB", String.Join("/", trade("qFundCode"), trade("qStockCode"), CDec(trade("FaceValue")), CDec(trade("Price")), CDec(trade("WSPrice")), trade("qCPCode"), trade("Uploaded")))
+            Dim breach As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = Convert.ToString(trade("qOrderBreachID")))
+            Assert.Equal("BND/P", breach("qProductType") & "/" & breach("ApprovalFlag"))
+        Finally
+            For Each trade As DataRow In trades()
+                AppServer.Store.Delete("_FoAAABreachAprTrn", "qBreachID", trade("qOrderBreachID"))
+                AppServer.Store.Delete("_FoAAABreachDetailTrn", "qBreachID", trade("qOrderBreachID"))
+            Next
+            AppServer.Store.Delete("FoBndPositionTrn", "Remarks", stamp)
+        End Try
     End Sub
 
     ' ---- Front office batch upload ----

@@ -62,8 +62,8 @@ Namespace Services
         End Function
 
         Public Function AddFoBndTransactionWS(ByVal ToTable As DataTable, ByVal BndStock As String, ByVal TranMethod As String, ByVal stOrderBreachID As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal SettCurr As String, ByVal CalcCoupon As Decimal, ByVal CalcBuyYield As Decimal, ByVal CounterParty As String, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal FrontBack As Boolean, ByVal MaturityDt As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal AccDate As Date, ByVal CalcMargin As Decimal, ByVal CrossTrade As Integer, ByVal PriceType As String, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal calcMarginYield As Decimal, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double, ByVal arg34 As Boolean, ByVal arg35 As String, ByVal arg36 As Boolean) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.AddFoBndTransactionWS
-            Save(ToTable)
-            Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "AccInt", AccInt)
+            ' The wholesale trades are booked as AddFoBndTransaction books them, the wholesale (mark-up) price as the WS price.
+            Return AddFoBndTransaction(ToTable, BndStock, TranMethod, stOrderBreachID, Frequency, DealDate, ValueDate, SettCurr, CalcCoupon, CalcBuyYield, CounterParty, CalcPrice, PriceMax, LCD, NCD, FrontBack, MaturityDt, arg17, arg18, AccDate, CalcMargin, CrossTrade, PriceType, MmEditRemark, DealerName, arg34, arg35)
         End Function
 
         Public Sub AssignVetoandLimitTable(ByRef DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
@@ -282,7 +282,10 @@ Namespace Services
         End Function
 
         Public Function GetFoBndTranDuplicate(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal AllocateUnit As Integer, ByVal CalcPrice As Decimal, ByVal CalcMargin As Decimal, ByVal CounterParty As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranDuplicate
-            Return Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qFundCode", qFundCode)
+            ' The fund's trades of the bond on the deal date with the same face value (a sale's units come negative, its code
+            ' ending in S where a purchase's ends in P), price, wholesale price and counterparty.
+            Return RowsWhere(New dsProBndFo.FoBndPositionTrnDataTable, Function(r) Matches(r, {"qStockCode", BndStock, "qFundCode", qFundCode, "FaceValue", CDbl(Math.Abs(AllocateUnit)), "Price", CDbl(CalcPrice), "WSPrice", CDbl(CalcMargin), "qCPCode", CounterParty}) AndAlso
+                             InRange(r, "TradeDate", DealDate, DealDate) AndAlso Right(Text(r("qTrnCode")), 1).ToUpper() = If(AllocateUnit < 0, "S", "P"))
         End Function
 
         Public Function GetFoBondStockView(ByVal StockCode As String) As dsProBndFo.FoBndStockViewDataTable Implements IRadarBondService.GetFoBondStockView
