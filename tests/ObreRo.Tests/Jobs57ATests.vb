@@ -52,6 +52,8 @@ Public Class Jobs57ATests
         Assert.Equal(4.1D, CDec(held("Price")))
         Assert.Equal(131200.0, CDbl(held("MarketValueFC")))
         Assert.Equal(126760D, CDec(held("CostFC")))
+        ' FUND01's 4707 is costed at its equity holding's average, 97.00, not offset by its SBL lending position.
+        Assert.Equal(97.0, CDbl(rows.Select("TTrade = 0 AND qStockCode = '4707'").Single()("AvgCost")))
     End Sub
 
     ' BOND > Order Fund View: a bond order of the group's funds is listed with the bond's name, asset

@@ -145,10 +145,11 @@ Namespace Services
         End Function
 
         Public Function GetAvgCostFCEQT_ByDateFundGrpStock(ByVal GetBoBizDate As Date, ByVal FundGrpCode As String, ByVal qStockCode As String) As Double Implements IRadarStockService.GetAvgCostFCEQT_ByDateFundGrpStock
-            ' The average cost, in the funds' currency, of the group's funds' holdings of the stock on the date:
-            ' their cost (CostFC, else CostSC where only that is stored) over their units; 0 where none are held.
+            ' The average cost, in the funds' currency, of the group's funds' equity holdings of the stock on the date
+            ' (not its SBL lending positions): their cost (CostFC, else CostSC where only that is stored) over their
+            ' units; 0 where none are held.
             Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
-            Dim held As DataRow() = HoldingsOn(GetBoBizDate, "qStockCode", qStockCode).Where(Function(h) OfFunds(h, funds)).ToArray()
+            Dim held As DataRow() = HoldingsOn(GetBoBizDate, "qStockCode", qStockCode, "qProductType", "EQT").Where(Function(h) OfFunds(h, funds)).ToArray()
             Dim units As Double = held.Sum(Function(h) Num(h("UnitFaceValue")))
             Return If(units = 0, 0, held.Sum(Function(h) Num(h(If(h.Table.Columns.Contains("CostFC") AndAlso Not IsDBNull(h("CostFC")), "CostFC", "CostSC")))) / units)
         End Function
