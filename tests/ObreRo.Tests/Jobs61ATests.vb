@@ -21,7 +21,9 @@ Public Class Jobs61ATests
     ' listed, and the one picked loads its units. CPN2027 bought for FUND02 is listed among them as a
     ' holding of its own, and closed in full it is listed no more. A new product UPTJ7 opened for FUND01 is
     ' picked again with the terms it was saved with, and its opening loaded from Edit and saved with other
-    ' units replaces itself: its one holding holds the new units.
+    ' units replaces itself: its one holding holds the new units. A close of 20,000 loaded from Edit and saved
+    ' unchanged is applied once (100,000 left, the close listed once), and reversed from the Reverse list it
+    ' leaves the listing and gives the holding its 120,000 back.
     <Fact>
     Public Sub UniversalProductListHoldingListsTheStocksHoldings()
         SignIn()
@@ -29,6 +31,7 @@ Public Class Jobs61ATests
         Dim listed As List(Of String) = Nothing, units As String = Nothing
         Dim listedOpen As List(Of String) = Nothing, fundsOpen As List(Of String) = Nothing, unitsOpened As String = Nothing
         Dim picked As Object() = Nothing, newHeld As List(Of String) = Nothing
+        Dim closedOnce As List(Of String) = Nothing, editedHeld As List(Of String) = Nothing, afterReverse As List(Of String) = Nothing, reversedHeld As List(Of String) = Nothing
         OpenTab(uc, "Universal Product Transaction", Sub()
                                                          uc.cmbStockCode.SetMyValue("CPN2027")
                                                          uc.txtUnit.Text = "40000"
@@ -98,13 +101,57 @@ Public Class Jobs61ATests
                                                                                           Press(f, "btnSelect")
                                                                                       End Sub)
                                                          Press(uc, "btnHolding")
+                                                         uc.txtPrice.Text = "1"
+                                                         uc.gvUPT.SetRowCellValue(0, "UnitFaceValue", 20000)
+                                                         Press(uc, "btnSave")
+                                                         Dim heldOf = Function() As List(Of String)
+                                                                          Dim held As List(Of String) = Nothing
+                                                                          uc.cmbTranType.SelectedIndex = 1
+                                                                          WhenShown(Of FormGENHolding)(Sub(f)
+                                                                                                           f.cmbStockCode.SetMyValue("UPTJ7")
+                                                                                                           Press(f, "btnList")
+                                                                                                           held = ListedIn(f.gcUPT, "UnitFaceValue")
+                                                                                                           f.gvUPT.SelectRow(0)
+                                                                                                           Press(f, "btnSelect")
+                                                                                                       End Sub)
+                                                                          Press(uc, "btnHolding")
+                                                                          Return held
+                                                                      End Function
+                                                         uc.cmbTranType.SelectedIndex = 2
+                                                         WhenShown(Of FormGENTrnListing)(Sub(f)
+                                                                                             f.cmbStockCode.EditValue = "UPTJ7"
+                                                                                             Press(f, "btnSearch")
+                                                                                             f.gvTrnList.FocusedRowHandle = ListedIn(f.gcTrnList, "qTrnCode").IndexOf("GC")
+                                                                                             Press(f, "btnSelect")
+                                                                                         End Sub)
+                                                         Press(uc, "btnTrnList")
+                                                         Press(uc, "btnSave")
+                                                         editedHeld = heldOf()
+                                                         uc.cmbTranType.SelectedIndex = 2
+                                                         WhenShown(Of FormGENTrnListing)(Sub(f)
+                                                                                             f.cmbStockCode.EditValue = "UPTJ7"
+                                                                                             Press(f, "btnSearch")
+                                                                                             closedOnce = ListedIn(f.gcTrnList, "qTrnCode")
+                                                                                             f.gvTrnList.SetRowCellValue(closedOnce.IndexOf("GC"), "Select", True)
+                                                                                             Press(f, "btnReverse")
+                                                                                             f.cmbStockCode.EditValue = "UPTJ7"
+                                                                                             Press(f, "btnSearch")
+                                                                                             afterReverse = ListedIn(f.gcTrnList, "qTrnCode")
+                                                                                             f.Close()
+                                                                                         End Sub)
+                                                         Press(uc, "btnReverse")
+                                                         reversedHeld = heldOf()
                                                      End Sub)
         For Each table As String In {"aaAAASecuritySdf", "aaDerSecurityPdf", "BoAAAPositionTrn", "BoAAAPositionMstHst"}
             AppServer.Store.Delete(table, "qStockCode", "UPTJ7")
         Next
-        Assert.Equal(Enumerable.Repeat(FendarenMultilingual.Class_EN_US.Str_Saved, 4), Messages)
+        Assert.Equal(Enumerable.Repeat(FendarenMultilingual.Class_EN_US.Str_Saved, 6).Append(FendarenMultilingual.Class_EN_US.Str_TrnReverseDone), Messages)
         Assert.Equal(New Object() {"ASSETA01", "AMORT", 3, "0.05", "6"}, picked)
         Assert.Equal(120000D, CDec(Assert.Single(newHeld)))
+        Assert.Equal(100000D, CDec(Assert.Single(editedHeld)))
+        Assert.Equal({"GO", "GC"}, closedOnce.ToArray())
+        Assert.Equal({"GO"}, afterReverse.ToArray())
+        Assert.Equal(120000D, CDec(Assert.Single(reversedHeld)))
         Assert.Equal(2, listedOpen.Count)
         Assert.Equal({"FUND03", "FUND02"}, fundsOpen.ToArray())
         Assert.Equal(40000D, CDec(unitsOpened))

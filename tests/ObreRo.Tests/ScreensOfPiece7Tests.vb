@@ -132,7 +132,9 @@ Public Class ScreensOfPiece7Tests
     ' benchmark, lists the fund's bonds and their holding period returns; a yield spread of 0.5% on
     ' MGS2030 (the bond held: 3.9% yearly to 15 Jun 2030, yield 3.51%, price 101.25) prices it at 4.01% on the
     ' last business day (14 Dec 2026: 99.6280, moving toward 100 as the days pass), its 5,000,000 of face then
-    ' moving by the projected value less 5,062,500 (-81,097.74 on 14 Dec).
+    ' moving by the projected value less 5,062,500 (-81,097.74 on 14 Dec). Deep Mining on MGS2030 (duration 3.17)
+    ' lists the stored bonds nearest in duration within the tolerance, at most the count asked; the row's bond
+    ' changed to GII2031 is GII2031 at the row's price, 101.25: FUND02's 3,000,000 of it, 4.07% half-yearly.
     <Fact>
     Public Sub FundAndBondAnalyticsOpen()
         SignIn()
@@ -141,6 +143,7 @@ Public Class ScreensOfPiece7Tests
         Assert.Empty(Messages)
         Dim bond As New ObreRo.UcRPBondAnalytics
         Dim benchmark As String = Nothing, bonds As List(Of String) = Nothing, returns As DataTable = Nothing, projected As DataRow = Nothing
+        Dim mined As New List(Of List(Of String)), changed As DataRow = Nothing
         OpenTab(bond, "Bond Analytics", Sub()
                                             Application.DoEvents()
                                             Dim fundCode = Find(Of FendarenControls.FendarenLookUpEdit)(bond, "cmbFundCode")
@@ -152,11 +155,20 @@ Public Class ScreensOfPiece7Tests
                                             Find(Of DevExpress.XtraEditors.DateEdit)(bond, "dtpEndDate").DateTime = New Date(2026, 12, 14)
                                             Press(bond, "btnRefresh")
                                             bonds = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBondSim"), "qStockCode")
-                                            returns = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBHR").DataSource, DataTable)
+                                            returns = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBHR").DataSource, DataTable).Copy()
                                             Dim sim = ViewOf(bond, "gcBondSim")
                                             sim.FocusedRowHandle = bonds.IndexOf("MGS2030")
                                             sim.SetRowCellValue(sim.FocusedRowHandle, "YieldSpread", 0.005)
-                                            projected = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBondSim").DataSource, DataTable).Select("qStockCode = 'MGS2030'")(0)
+                                            projected = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBondSim").DataSource, DataTable).Copy().Select("qStockCode = 'MGS2030'")(0)
+                                            For Each asked In {({0.01, 20}), ({1.0, 2})}
+                                                AllControls(bond).OfType(Of ToolStrip).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Deep Mining").PerformClick()
+                                                bond.calcDurTolerance.EditValue = asked(0)
+                                                bond.calcTop.EditValue = asked(1)
+                                                AllControls(bond.fpDeepMining).OfType(Of Button).First(Function(b) b.Text = "Search").PerformClick()
+                                                mined.Add(ListedIn(bond.gcDM, "qStockCode"))
+                                            Next
+                                            sim.SetRowCellValue(sim.FocusedRowHandle, "qStockCode", "GII2031")
+                                            changed = CType(Find(Of DevExpress.XtraGrid.GridControl)(bond, "gcBondSim").DataSource, DataTable).Rows(sim.GetFocusedDataSourceRowIndex())
                                         End Sub)
         Assert.Empty(Messages)
         Assert.Equal("INDEXB02", benchmark)
@@ -167,6 +179,11 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal("0.039 1 2030-06-15", CDbl(projected("Coupon")) & " " & CInt(projected("Frequency")) & " " & CDate(projected("MaturityDate")).ToString("yyyy-MM-dd"))
         Assert.InRange(price, 99.45, 99.75)
         Assert.InRange(CDbl(projected("CleanMVDiff")), price * 50000 - 5062500 - 5, price * 50000 - 5062500 + 5)
+        Assert.Equal({"MGS2030"}, mined(0).ToArray())
+        Assert.Equal({"MGS2030", "BND96"}, mined(1).ToArray())
+        Assert.Equal("Government Investment Issue 2031 0.0407 2", changed("StockName") & " " & CDbl(changed("Coupon")) & " " & CInt(changed("Frequency")))
+        Assert.Equal({3037500.0, 25437.5}, {CDbl(changed("CleanMVFC")), CDbl(changed("AccruedInterest"))})
+        Assert.Equal(4.29, CDbl(changed("MDuration")), 2)
     End Sub
 
     ' PORTFOLIO > GST Client Wizard: New without a client code saves nothing and keeps the wizard

@@ -6,7 +6,7 @@ Namespace RS_RadarDerivative
             Inherits FendarenDataTable(Of spBADeepMiningRow)
 
             Public Sub New()
-                MyBase.New("spBADeepMining", "Coupon", GetType(Int32), "ExcelBasis", GetType(String), "Frequency", GetType(String), "KLSESectorName", GetType(String), "LCD", GetType(DateTime), "MaturityDate", GetType(DateTime), "NCD", GetType(DateTime), "qAssetClass", GetType(String), "StockCurrency", GetType(String), "StockDesc", GetType(String), "StockName", GetType(String), "Convexity", GetType(Decimal), "MDuration", GetType(Decimal), "YTM", GetType(Decimal), "qStockCode", GetType(String))
+                MyBase.New("spBADeepMining", "Coupon", GetType(Decimal), "ExcelBasis", GetType(String), "Frequency", GetType(String), "KLSESectorName", GetType(String), "LCD", GetType(DateTime), "MaturityDate", GetType(DateTime), "NCD", GetType(DateTime), "qAssetClass", GetType(String), "StockCurrency", GetType(String), "StockDesc", GetType(String), "StockName", GetType(String), "Convexity", GetType(Decimal), "MDuration", GetType(Decimal), "YTM", GetType(Decimal), "qStockCode", GetType(String))
             End Sub
 
             Public Function NewspBADeepMiningRow() As spBADeepMiningRow
@@ -21,11 +21,11 @@ Namespace RS_RadarDerivative
                 MyBase.New(builder)
             End Sub
 
-            Public Property Coupon As Integer
+            Public Property Coupon As Decimal
                 Get
-                    Return GetValue(Of Integer)("Coupon")
+                    Return GetValue(Of Decimal)("Coupon")
                 End Get
-                Set(ByVal value As Integer)
+                Set(ByVal value As Decimal)
                     Me("Coupon") = value
                 End Set
             End Property

@@ -38,8 +38,9 @@ Namespace Services
             ' One position transaction a fund of the grid, all of the parcel. An opening (GO) holds each fund's units
             ' as a position of its own (the transaction's id its master) in the parcel, from the accounting date, on the
             ' product's terms as List Holding and the close read them back (type, dates, rates, day count, frequency,
-            ' payment formula, valuation, investment type, currency), at its cost; a close (GC, its units sent negative) takes
-            ' its units off the position of the row (qMasterID) from the accounting date, and its cost in proportion.
+            ' payment formula, valuation, investment type, currency), at its cost; a close (GC, its units sent negative) is
+            ' kept with the units it closes, as the screen's grid holds them, on the position of the row (qMasterID),
+            ' whose holding is then worked out again from its events (GENHoldingFromEvents).
             ' A transaction loaded again from the listing (its qEventTrxID) is replaced, keeping its id, position and
             ' parcel; an opening is kept with what the listing reads back, and keeps its product's terms on the
             ' product's security rows, where the screen reads them when the product is picked.
@@ -52,7 +53,7 @@ Namespace Services
                 Dim units As Double = Num(row("UnitFaceValue"))
                 Upsert("BoAAAPositionTrn", 1, "qEventTrxID", sEventID, "qMasterID", sMasterID, "ParcelID", sParcelID, "qFundCode", Text(row("qFundCode")), "qStockCode", NewStockCode, "qProductType", "GEN", "qDerType", DerType, "qTrnCode", TrnCode,
                        "TradeDate", TradeDate, "AccDate", AccDate, "PayDate", SettleDate, "MaturityDate", MaturityDate, "PurchaseDate", PurchaseDate, "qCPCode", TradeCP, "RiskCPCode", RiskCP, "SettCurrency", Currency,
-                       "UnitFaceValue", units, "TranPrice", Num(Price), "TranYTM", Num(Yield), "SCGrossProceed", Num(row("GrossProceed")), "OtherFee", Num(row("Expenses")), "SCNetProceed", Num(row("NetProceed")), "Remarks", mmRemarks,
+                       "UnitFaceValue", If(TrnCode = "GC", -units, units), "TranPrice", Num(Price), "TranYTM", Num(Yield), "SCGrossProceed", Num(row("GrossProceed")), "OtherFee", Num(row("Expenses")), "SCNetProceed", Num(row("NetProceed")), "Remarks", mmRemarks,
                        "ParcelAveFlag", ParcelAve, "qInvType", InvType, "ValMethod", ValMethod, "LCD", LCD, "NCD", NCD, "CapProcDate", FirstPmtDate)
                 If TrnCode = "GO" Then
                     If edited IsNot Nothing Then Delete("BoAAAPositionMstHst", "qMasterID", sMasterID)
@@ -62,15 +63,45 @@ Namespace Services
                            "DerType", DerType, "qInvType", If(InvType, ""), "ValMethod", If(ValMethod, ""), "iCalcMethod", PmtFormula, "Basis", ExcelBasis, "Frequency", If(Frequency, ""), "fIntRate", If(InterestRate, ""),
                            "StockCurrency", Currency, "PurchaseDate", PurchaseDate, "PurchaseYTM", Num(Yield), "LCD", LCD, "NCD", NCD, "MaturityDate", MaturityDate, "UnitFaceValue", units, "CostSC", -Num(row("NetProceed")))
                 ElseIf TrnCode = "GC" Then
-                    Dim held As DataRow = LatestHoldings("qMasterID", sMasterID).FirstOrDefault()
-                    If held Is Nothing OrElse Num(held("UnitFaceValue")) = 0 Then Continue For
-                    Dim left As Double = Num(held("UnitFaceValue")) + units
-                    Dim position As New List(Of Object) From {"qMasterID", sMasterID, "HistoryDate", AccDate.Date, "UnitFaceValue", left, "CostSC", Num(held("CostSC")) * left / Num(held("UnitFaceValue"))}
-                    For Each column As DataColumn In held.Table.Columns
-                        If Not {"qMasterID", "HistoryDate", "UnitFaceValue", "CostSC"}.Contains(column.ColumnName) Then position.AddRange({column.ColumnName, held(column)})
-                    Next
-                    Upsert("BoAAAPositionMstHst", 2, position.ToArray())
+                    GENHoldingFromEvents(sMasterID)
                 End If
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' The holding of a universal product position as its events not reversed make it, a row on each event's
+        ''' accounting date: from the holding stored before its first event (none for a position its opening made), an
+        ''' opening (GO) adds its units and cost, a close (GC) takes its units off and its cost in proportion, on the
+        ''' position's terms as stored; with nothing held (its opening reversed) a close takes nothing off.
+        ''' </summary>
+        Private Shared Sub GENHoldingFromEvents(ByVal masterID As String)
+            Dim dated = Function(r As DataRow, c As String) If(IsDBNull(r(c)), Date.MinValue, CDate(ToType(r(c), GetType(Date))).Date)
+            Dim history As DataRow() = StoreRows("BoAAAPositionMstHst", "qMasterID", masterID).Select().OrderBy(Function(r) dated(r, "HistoryDate")).ToArray()
+            Dim events As DataRow() = StoreRows("BoAAAPositionTrn", "qMasterID", masterID).Select().OrderBy(Function(e) dated(e, "AccDate")).ThenBy(Function(e) Text(e("qTrnCode")) <> "GO").ToArray()
+            If history.Length = 0 OrElse events.Length = 0 Then Return
+            Dim first As Date = dated(events(0), "AccDate"), terms As DataRow = history.Last()
+            Dim before As DataRow = history.LastOrDefault(Function(r) dated(r, "HistoryDate") < first)
+            Dim units As Double = If(before Is Nothing, 0, Num(before("UnitFaceValue")))
+            Dim cost As Double = If(before Is Nothing, 0, Num(before("CostSC")))
+            For Each row As DataRow In history.Where(Function(r) dated(r, "HistoryDate") >= first)
+                Delete("BoAAAPositionMstHst", "qMasterID", masterID, "HistoryDate", dated(row, "HistoryDate"))
+            Next
+            For Each evt As DataRow In events.Where(Function(e) Not Reversed(e))
+                Dim held As Double = units
+                If Text(evt("qTrnCode")) = "GO" Then
+                    units += Num(evt("UnitFaceValue"))
+                    cost -= Num(evt("SCNetProceed"))
+                ElseIf held <> 0 Then
+                    units -= Num(evt("UnitFaceValue"))
+                    cost *= units / held
+                Else
+                    Continue For
+                End If
+                Dim position As New List(Of Object) From {"qMasterID", masterID, "HistoryDate", dated(evt, "AccDate"), "UnitFaceValue", units, "CostSC", cost}
+                For Each column As DataColumn In terms.Table.Columns
+                    If Not {"qMasterID", "HistoryDate", "UnitFaceValue", "CostSC"}.Contains(column.ColumnName) Then position.AddRange({column.ColumnName, terms(column)})
+                Next
+                Upsert("BoAAAPositionMstHst", 2, position.ToArray())
             Next
         End Sub
 
@@ -96,8 +127,67 @@ Namespace Services
         End Function
 
         Public Function GetBondAnalyticsSingleBond(ByVal FundCode As String, ByVal BondCode As String, ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String, ByVal T1UFVChg As Double, ByVal PriceCurr As Double, ByVal PurchaseYTM As Double) As dsProRskPa.spBondAnalyticsSingleBondDataTable Implements IRadarDerivativeService.GetBondAnalyticsSingleBond
-            Return Filtered(New dsProRskPa.spBondAnalyticsSingleBondDataTable, "qFundCode", FundCode, "qBenchmarkCode", BenchmarkCode, "PriceCurr", PriceCurr, "PurchaseYTM", PurchaseYTM)
+            ' The bond asked (none where it is no bond of aaBndSecurityPdf) with its masters' name, terms, sector, country,
+            ' issuer and the issuer's agency's rating of its rank, on the end date at the price and purchase yield sent, as
+            ' the fund's analytic rows hold their bonds: the fund's face value of it (its analytic row's, else the units
+            ' simulated, T1UFVChg) at the price, the interest accrued and their sum (in the fund's currency: ExchgRate is the
+            ' bond's currency a unit of the fund's), the duration and convexity at the yield of the price (BondMeasures), the
+            ' value of a basis point (duration x value / 10,000), the fund's NAV; no spread is projected (the projected
+            ' prices are the price), at horizons of 3 months to 3 years.
+            Dim result As New dsProRskPa.spBondAnalyticsSingleBondDataTable
+            Dim bond As DataRow = StoreRows("aaBndSecurityPdf", "qStockCode", If(BondCode, "")).Select().FirstOrDefault()
+            If bond Is Nothing Then Return result
+            Dim accrued, yield, duration, convexity As Double
+            BondMeasures(bond, EndDate, PriceCurr, accrued, yield, duration, convexity)
+            Dim held As DataRow = StoreRows("spBondAnalytics", "qFundCode", FundCode, "qStockCode", BondCode, "qBenchmarkCode", BenchmarkCode).Select().FirstOrDefault()
+            Dim face As Double = If(held Is Nothing, T1UFVChg, Num(held("UnitFaceValue")))
+            Dim currency As String = SecurityField(BondCode, "StockCurrency", "aaBndSecurityPdf", "qStockCode")
+            Dim rate As Double = ExchangeRate(Desc("FundCurrency", "aaAAAFundSdf", "qFundCode", FundCode), currency, EndDate)
+            If rate = 0 Then rate = 1
+            Dim clean As Double = Math.Round(face * PriceCurr / 100 / rate, 2, MidpointRounding.AwayFromZero)
+            Dim value As Double = clean + Math.Round(face * accrued / 100 / rate, 2, MidpointRounding.AwayFromZero)
+            Dim issuer As String = If(Text(bond("qIssuerCode")), "")
+            Dim rating As DataRow = StoreRows("aaBndRatingPdf", "qRank", If(Text(bond("qRank")), ""), "Agency", Desc("Rating", "aaAAAIssuerSdf", "qIssuerCode", issuer)).Select().FirstOrDefault()
+            Dim row As DataRow = result.NewRow()
+            Dim values As Object() = {"StockName", SecurityField(BondCode, "StockName", "aaBndSecurityPdf", "qStockCode"), "StockDesc", bond("Description"), "qAssetClass", bond("qAssetClass"), "StockCurrency", currency,
+                "KLSESectorName", Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", bond("qKLSESector")), "CountryName", Desc("CountryName", "aaAAACountrySdf", "qCountryID", bond("qCountryID")),
+                "IssuerName", Desc("IssuerName", "aaAAAIssuerSdf", "qIssuerCode", issuer), "IssuerGrpName", Desc("IssuerGrpName", "aaAAAIssuerGrpSdf", "qIssuerGrpCode", Desc("qIssuerGrpCode", "aaAAAIssuerSdf", "qIssuerCode", issuer)),
+                "Rating", If(rating Is Nothing, "", rating("Rating")), "RatingAgency", If(rating Is Nothing, "", rating("Agency")), "qProductType", SecurityField(BondCode, "qProductType", "aaBndSecurityPdf", "qStockCode"), "qRank", bond("qRank"),
+                "ExchgRate", rate, "NAV", LatestNav(FundCode, EndDate), "PriceCurr", PriceCurr, "PurchaseYTM", PurchaseYTM, "CleanMVFC", clean, "AccruedInterest", value - clean, "MarketValueFC", value,
+                "Coupon", Num(bond("Coupon")), "ExcelBasis", Num(bond("ExcelBasis")), "Frequency", Num(bond("Frequency")), "LCD", bond("LCD"), "NCD", bond("NCD"), "MaturityDate", bond("MaturityDate"),
+                "Tenor", YearFraction(EndDate, CDate(ToType(bond("MaturityDate"), GetType(Date))), CInt(Num(bond("ExcelBasis")))), "MDuration", duration, "Convexity", convexity, "PVBP", Math.Round(duration * value / 10000, 2, MidpointRounding.AwayFromZero)}
+            For i As Integer = 0 To values.Length - 2 Step 2
+                row(CStr(values(i))) = ToType(If(values(i + 1), ""), result.Columns(CStr(values(i))).DataType)
+            Next
+            For Each horizon As String In {"", "M3", "M6", "M9", "M12", "M24", "M36"}
+                row("YieldSpread" & horizon) = 0
+                row("ProjPrice" & horizon) = PriceCurr
+                If horizon <> "" Then row("MTenor" & horizon) = Val(horizon.Substring(1)) / 12
+            Next
+            result.Rows.Add(row)
+            result.AcceptChanges()
+            Return result
         End Function
+
+        ''' <summary>
+        ''' A bond's (aaBndSecurityPdf) measures on the date at the clean price (per 100 of face): the interest accrued on
+        ''' 100 of face (GetBndAccrInterest, from its last coupon date), the yield of the price (GetBondYield), and at that
+        ''' yield the modified duration and convexity, from its price (GetBondPrice) a basis point either side over the
+        ''' price with interest; all 0 where it has matured or the price is none.
+        ''' </summary>
+        Private Shared Sub BondMeasures(ByVal bond As DataRow, ByVal onDate As Date, ByVal price As Double, ByRef accrued As Double, ByRef yield As Double, ByRef duration As Double, ByRef convexity As Double)
+            Dim bonds As New RadarBondService()
+            Dim maturity As Date = CDate(ToType(bond("MaturityDate"), GetType(Date)))
+            Dim frequency As Integer = CInt(Num(bond("Frequency"))), basis As Integer = CInt(Num(bond("ExcelBasis")))
+            Dim coupon As Decimal = CDec(Num(bond("Coupon")))
+            accrued = 0 : yield = 0 : duration = 0 : convexity = 0
+            If price <= 0 OrElse onDate >= maturity Then Return
+            accrued = bonds.GetBndAccrInterest(onDate, CDate(ToType(bond("LCD"), GetType(Date))), CDate(ToType(bond("NCD"), GetType(Date))), coupon, frequency, basis, 0, 0, maturity, Nothing, Nothing)
+            yield = bonds.GetBondYield(onDate, maturity, frequency, basis, coupon, CDec(price), False)
+            Dim at = Function(y As Double) bonds.GetBondPrice(onDate, maturity, Text(frequency), Text(basis), Text(coupon), Text(y), False, onDate)
+            duration = (at(yield - 0.0001) - at(yield + 0.0001)) / 0.0002 / (price + accrued)
+            convexity = (at(yield - 0.0001) + at(yield + 0.0001) - 2 * at(yield)) / 0.00000001 / (price + accrued)
+        End Sub
 
         Public Function GetCurFWDMaturityList(ByVal Cycle As String, ByVal FundCode As String) As DsProDevFo.pGetCurFWDMaturityListDataTable Implements IRadarDerivativeService.GetCurFWDMaturityList
             Return Filtered(New DsProDevFo.pGetCurFWDMaturityListDataTable, "qCycle", Cycle, "qFundCode", FundCode)
@@ -140,7 +230,8 @@ Namespace Services
         End Function
 
         Public Function GetGENTrnListing(ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarDerivativeService.GetGENTrnListing
-            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", FundCode, "qStockCode", StockCode, "TradeDate", TradeDate)
+            ' The transactions of the fund and stock ("%%" any) traded on that date, but those reversed.
+            Return RowsWhere(New DsProGenBo.BoAAAPositionTrnDataTable, Function(r) Matches(r, {"qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "TradeDate", TradeDate}) AndAlso Not Reversed(r))
         End Function
 
         Public Function GetLNKFoTrnByOrderID(ByVal OrderID As String) As DsProDevFo.FoLnkPositionTrnDataTable Implements IRadarDerivativeService.GetLNKFoTrnByOrderID
@@ -191,8 +282,18 @@ Namespace Services
         End Function
 
         Public Function ReverseGENEvent(ByVal ToTable As DataTable, ByVal RevAccDate As Date) As Boolean Implements IRadarDerivativeService.ReverseGENEvent
-            Save(ToTable)
-            Return True
+            ' Each event ticked is marked reversed on the accounting date, so it leaves the listing, and its position's
+            ' holding is worked out again from the events left; True when an event was reversed (none is when none was ticked).
+            Dim reversed As Integer = 0
+            For Each sent As DataRow In ToTable.Rows
+                Dim eventID As String = Text(sent("qEventTrxID"))
+                Dim stored As DataRow = StoreRows("BoAAAPositionTrn", "qEventTrxID", eventID).Select().FirstOrDefault()
+                If eventID = "" OrElse stored Is Nothing Then Continue For
+                Upsert("BoAAAPositionTrn", 1, "qEventTrxID", eventID, "ReversalFlag", 1, "RevDate", RevAccDate)
+                GENHoldingFromEvents(Text(stored("qMasterID")))
+                reversed += 1
+            Next
+            Return reversed > 0
         End Function
 
         Public Function ReverseLNKEvent(ByVal ToTable As DataTable, ByVal arg1 As Boolean, ByVal RevAccDate As Date, ByVal RevMatAccDate As Date) As Boolean Implements IRadarDerivativeService.ReverseLNKEvent
@@ -201,7 +302,32 @@ Namespace Services
         End Function
 
         Public Function RunBADeepMining(ByVal FundCode As String, ByVal DMStockCode As String, ByVal EndDate As Date, ByVal DMMDur As Double, ByVal calcDurTolerance As String, ByVal calcTop As String) As dsProRskPa.spBADeepMiningDataTable Implements IRadarDerivativeService.RunBADeepMining
-            Return Filtered(New dsProRskPa.spBADeepMiningDataTable, "qFundCode", FundCode)
+            ' The bonds of the store (aaBndSecurityPdf) whose modified duration on the end date lies within the tolerance of
+            ' the duration asked, the nearest first, at most the count asked, with their terms and their yield, duration and
+            ' convexity (BondMeasures) at the price of the fund's analytic row of the bond; where the fund holds it not, at
+            ' par (100), as no bond prices are stored.
+            Dim result As New dsProRskPa.spBADeepMiningDataTable
+            Dim found As New List(Of Tuple(Of Double, DataRow))
+            For Each bond As DataRow In StoreRows("aaBndSecurityPdf").Rows
+                Dim code As String = If(Text(bond("qStockCode")), "")
+                Dim held As DataRow = StoreRows("spBondAnalytics", "qFundCode", FundCode, "qStockCode", code).Select().FirstOrDefault()
+                Dim accrued, yield, duration, convexity As Double
+                BondMeasures(bond, EndDate, If(held Is Nothing, 100, Num(held("PriceCurr"))), accrued, yield, duration, convexity)
+                If duration = 0 OrElse Math.Abs(duration - DMMDur) > Num(calcDurTolerance) Then Continue For
+                Dim row As DataRow = result.NewRow()
+                Dim values As Object() = {"qStockCode", code, "StockName", SecurityField(code, "StockName", "aaBndSecurityPdf", "qStockCode"), "StockDesc", bond("Description"), "StockCurrency", SecurityField(code, "StockCurrency", "aaBndSecurityPdf", "qStockCode"),
+                    "qAssetClass", bond("qAssetClass"), "KLSESectorName", Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", bond("qKLSESector")), "Coupon", Num(bond("Coupon")), "ExcelBasis", Num(bond("ExcelBasis")),
+                    "Frequency", Num(bond("Frequency")), "MaturityDate", bond("MaturityDate"), "LCD", bond("LCD"), "NCD", bond("NCD"), "YTM", yield, "MDuration", duration, "Convexity", convexity}
+                For i As Integer = 0 To values.Length - 2 Step 2
+                    row(CStr(values(i))) = ToType(values(i + 1), result.Columns(CStr(values(i))).DataType)
+                Next
+                found.Add(Tuple.Create(Math.Abs(duration - DMMDur), row))
+            Next
+            For Each nearest In found.OrderBy(Function(f) f.Item1).Take(CInt(Num(calcTop)))
+                result.Rows.Add(nearest.Item2)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function RunDeepMining(ByVal FundCode As String, ByVal SamEndDate As Date, ByVal ProductType As String, ByVal calcTargetPerc As String, ByVal calcTop As String) As dsProRskPa.spFADeepMiningDataTable Implements IRadarDerivativeService.RunDeepMining
