@@ -184,7 +184,10 @@ Public Class DerivativeDealScreensTests
 
     ' PORTFOLIO > Linked Note Deal Entry (created with Set_Flag(False), the back-office form): the
     ' back-office dates and Reverse are shown and the treasury dealer is not; without a counterparty
-    ' nothing is booked and the entries stay; with one the deal is booked and the screen starts again.
+    ' nothing is booked and the entries stay; with one the deal is booked, with its holding, and the
+    ' screen starts again. Reverse lists the linked notes of its trade date (2 January 2026, not the
+    ' sample equity purchase TRX00000301 of that day); the deal ticked and reversed leaves the listing
+    ' and its holding goes.
     <Fact>
     Public Sub LinkedNoteBackOfficeBooksTheDealOnceItsCounterpartyIsGiven()
         SignIn()
@@ -192,9 +195,13 @@ Public Class DerivativeDealScreensTests
         uc.Set_Flag(False)
         Dim reverseShown As Boolean = False, dealerShown As Boolean = True
         Dim messagesWithoutCP As Integer = -1, principalKept As Decimal = 0, cpAfter As Object = "unset"
+        Dim held As Integer = 0, listed As List(Of String) = Nothing, listedAfter As List(Of String) = Nothing
+        Dim holding = Function() AppServer.Store.Table("sp_GetDevMstFundView").Select("qFundCode = 'DDSF2' AND qProductType = 'LNK'").Length
         OpenTab(uc, "Linked Note Deal Entry", Sub()
                                                   reverseShown = Find(Of Control)(uc, "btnReverse").Visible
                                                   dealerShown = Find(Of Control)(uc, "txtTreasuryDealer").Visible
+                                                  Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtpTradeDate").Focus()
+                                                  Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtpTradeDate").DateTime = New Date(2026, 1, 2)
                                                   EnterLinkedNote(uc, "")
                                                   CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcLNKDeal").MainView, DevExpress.XtraGrid.Views.Base.ColumnView).SetRowCellValue(0, "qFundCode", "DDSF2")
                                                   Press(uc, "btnSave")
@@ -203,13 +210,29 @@ Public Class DerivativeDealScreensTests
                                                   Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCP").EditValue = "BRK01"
                                                   Press(uc, "btnSave")
                                                   cpAfter = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCP").EditValue
+                                                  held = holding()
+                                                  WhenShown(Of ObreRo.FormLNKListing)(Sub(f)
+                                                                                          Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtpTradeDate").DateTime = New Date(2026, 1, 2)
+                                                                                          Press(f, "btnSearch")
+                                                                                          Dim view = ViewOf(f, "gcTrnList")
+                                                                                          listed = ShownIn(view, "qFundCode").Zip(ShownIn(view, "qStockCode"), Function(fund, stock) fund & " " & stock).ToList()
+                                                                                          view.SetRowCellValue(listed.IndexOf("DDSF2 DLN*MYR*B01"), "Select", True)
+                                                                                          Press(f, "btnReverse")
+                                                                                          Press(f, "btnSearch")
+                                                                                          listedAfter = ShownIn(ViewOf(f, "gcTrnList"), "qFundCode")
+                                                                                      End Sub)
+                                                  Press(uc, "btnReverse")
                                               End Sub)
         Assert.True(reverseShown)
         Assert.False(dealerShown)
         Assert.Equal(0, messagesWithoutCP)
         Assert.Equal(150000D, principalKept)
-        Assert.Single(Messages)
+        Assert.Equal("1 linked note deal(s) booked.", Messages(0))
         Assert.Equal("", CStr(cpAfter))
+        Assert.Equal(1, held)
+        Assert.Equal({"DDSF2 DLN*MYR*B01"}, listed.ToArray())
+        Assert.DoesNotContain("DDSF2", listedAfter)
+        Assert.Equal(0, holding())
     End Sub
 
     ' PORTFOLIO > Derivative Structure Product Screen: the product picked gives its currency and type;

@@ -4,10 +4,15 @@ Imports ObreRo
 Public Class Jobs46ETests
 
     ' PRIVATE BANKING > Linked Note Deal Entry, List: the order LNKORD01 picked loads with the stock
-    ' code of its counterparty's short code (CUST01: C01), and Save deals it under that code.
+    ' code of its counterparty's short code (CUST01: C01), and Save deals it under that code and mails
+    ' its representative (AYUSOF) through the application server's mail service (the company setting
+    ' EmailService): an .eml in the server's Outbox, and no mail error.
     <Fact>
     Public Sub LinkedNoteOrderPickedFromTheListIsDealt()
         SignIn()
+        Dim outbox As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppServerFiles", "Outbox")
+        IO.Directory.CreateDirectory(outbox)
+        Dim before As String() = IO.Directory.GetFiles(outbox, "*.eml")
         Dim uc As New UCRDLNKDealEntry
         Dim stockCode As String = Nothing
         OpenTab(uc, "Linked Note Deal Entry", Sub()
@@ -23,7 +28,10 @@ Public Class Jobs46ETests
                                                   Press(uc, "btnSave")
                                               End Sub)
         Assert.Equal("DLN*MYR*C01", stockCode)
-        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_RecordSaved, Messages)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_RecordSaved}, Messages.ToArray())
+        Dim mails = Function() IO.Directory.GetFiles(outbox, "*.eml").Except(before).Select(AddressOf IO.File.ReadAllText).Where(Function(m) m.Contains("Subject: Aminah Yusof - DCI - Done")).ToList()
+        ReportScreensTests.WaitUntil(Function() mails().Any())
+        Assert.Contains("To: aminah@example.com", Assert.Single(mails()))
         Dim dealt As DataRow = Assert.Single(AppServer.Store.Table("FoLnkPositionTrn").Select("qLnkOrderID = 'LNKORD01'"))
         Assert.Equal("DLN*MYR*C01", CStr(dealt("qStockCode")))
         Assert.Equal("F", CStr(dealt("Uploaded")))

@@ -161,7 +161,14 @@ Namespace Services
         End Function
 
         Public Function GetLNKTrnListing(ByVal FundCode As String, ByVal TradeDate As Date, ByVal LP As String) As DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable Implements IRadarDerivativeService.GetLNKTrnListing
-            Return Filtered(New DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable, "qFundCode", FundCode, "TradeDate", TradeDate)
+            ' The deals of the fund ("%%": every fund) traded on the date under one of the transaction codes asked ("LP", or
+            ' "LP|LM" to reverse), but those reversed, with the columns the deal entry loads a deal again from.
+            Dim codes As String() = If(LP, "").Split("|"c)
+            Dim result As DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable = ListRows(New DsProGenBo.pvBoAAAPositionTrnGetTrnMstExtDataTable, "qFundCode", KeyOrAll(FundCode))
+            For Each row As DataRow In result.Select()
+                If Reversed(row) OrElse Not codes.Any(Function(c) Same(row("qTrnCode"), c)) OrElse Not InRange(row, "TradeDate", TradeDate, TradeDate) Then result.Rows.Remove(row)
+            Next
+            Return result
         End Function
 
         Public Function GetSelectedYCurve(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BenchmarkCode As String) As dsProRskPa.aaAAAYieldCurveHstDataTable Implements IRadarDerivativeService.GetSelectedYCurve
@@ -196,8 +203,17 @@ Namespace Services
         End Function
 
         Public Function ReverseLNKEvent(ByVal ToTable As DataTable, ByVal arg1 As Boolean, ByVal RevAccDate As Date, ByVal RevMatAccDate As Date) As Boolean Implements IRadarDerivativeService.ReverseLNKEvent
-            Save(ToTable)
-            Return True
+            ' Each deal ticked is marked reversed on the accounting date, so it leaves the listing, and the holding it
+            ' booked (ProcessingService.LNKEvent) leaves the fund view; True when a deal was reversed (none is when none was ticked).
+            Dim reversed As Integer = 0
+            For Each sent As DataRow In ToTable.Rows
+                Dim eventID As String = Text(sent("qEventTrxID"))
+                If eventID = "" OrElse StoreRows("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", eventID).Rows.Count = 0 Then Continue For
+                Upsert("pvBoAAAPositionTrnGetTrnMstExt", 1, "qEventTrxID", eventID, "ReversalFlag", 1, "RevDate", RevAccDate)
+                Delete("sp_GetDevMstFundView", "qMasterID", eventID)
+                reversed += 1
+            Next
+            Return reversed > 0
         End Function
 
         Public Function RunBADeepMining(ByVal FundCode As String, ByVal DMStockCode As String, ByVal EndDate As Date, ByVal DMMDur As Double, ByVal calcDurTolerance As String, ByVal calcTop As String) As dsProRskPa.spBADeepMiningDataTable Implements IRadarDerivativeService.RunBADeepMining
