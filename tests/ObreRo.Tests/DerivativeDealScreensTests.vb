@@ -52,6 +52,11 @@ Public Class DerivativeDealScreensTests
         Dim listed As List(Of String) = Nothing, panelShown As Boolean = True, buttonShown As Boolean = True
         Dim stocks As List(Of String) = Nothing, ofGroup As List(Of String) = Nothing
         OpenTab(uc, "Derivative Event View", Sub()
+                                                 ' The look-ups' side buttons keep room for their glyphs on this screen, designed at a larger
+                                                 ' font (Mono draws no text in a button lower than its font's height and 9 px).
+                                                 Dim sideButtons = AllControls(Find(Of Control)(uc, "cmbFundGroup")).OfType(Of Button)().ToList()
+                                                 Assert.NotEmpty(sideButtons)
+                                                 Assert.All(sideButtons, Sub(b) Assert.True(b.Height >= b.Font.Height + 9, b.Text & " is " & b.Height & " px high"))
                                                  Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbAgentCode").EditValue = "AGT01"
                                                  Press(uc, "btnEnquiry")
                                                  listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt"), "qStockCode")
@@ -265,7 +270,8 @@ Public Class DerivativeDealScreensTests
                                                             PickFromList(uc, "CmbStock", "DDSCE01")
                                                             PickFromList(uc, "OutputStockCode", "DDSCE02")
                                                             Press(uc, "btnSearch")
-                                                            Find(Of DevExpress.XtraEditors.RadioGroup)(uc, "rgCalcBasis").SelectedIndex = 1
+                                                            ' The basis reads the caption the screen's code gives it, and the one clicked is taken.
+                                                            AllControls(Find(Of DevExpress.XtraEditors.RadioGroup)(uc, "rgCalcBasis")).OfType(Of RadioButton)().Single(Function(r) r.Text = FendarenMultilingual.Class_EN_US.Col_Cost).PerformClick()
                                                             Find(Of DevExpress.XtraEditors.TextEdit)(uc, "TxtCostRatio").Text = "0.4"
                                                             Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtUnitDenominator").Text = "4"
                                                             Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtUnitNumerator").Text = "1"

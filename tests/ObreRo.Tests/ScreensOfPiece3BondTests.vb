@@ -200,7 +200,13 @@ Public Class ScreensOfPiece3BondTests
         Dim trail As New List(Of String)
         OpenDialog(frm, Sub()
                             Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(frm, "Wizard")
-                            Find(Of RadioGroup)(frm, "RadioGrpStep1").SelectedIndex = 4
+                            ' The nine product types stand one under another, as the tall group lays them out; the one clicked is taken.
+                            Dim types As RadioButton() = AllControls(Find(Of RadioGroup)(frm, "RadioGrpStep1")).OfType(Of RadioButton)().ToArray()
+                            Assert.True(types.Skip(1).Select(Function(t, i) t.Left = types(i).Left AndAlso t.Top > types(i).Top).All(Function(x) x))
+                            types(4).PerformClick()
+                            ' The command buttons have room for their captions (Mono draws no text in a button lower than its font's height and 9 px).
+                            Dim nextButton As Button = WizardButton(wizard, wizard.NextText)
+                            Assert.True(nextButton.Height >= nextButton.Font.Height + 9, "Next is " & nextButton.Height & " px high")
                             Find(Of RadioGroup)(frm, "RadioGrpMode").SelectedIndex = 2
                             Find(Of FendarenControls.FendarenLookUpEdit)(frm, "CmbStockCode").SetMyValue("H19FEQ1")
                             WizardButton(wizard, wizard.NextText).PerformClick()

@@ -29,6 +29,9 @@ Public Class ScreensOfPiece3Tests
                                 Assert.Equal(0, CInt(ordinaryDay.Tag) And 3)
                                 ' The marks come from the screen's image list (its .resx image stream).
                                 Assert.NotNull(nationalDay.Image)
+                                ' The buttons' images from that list stand beside their captions, not over them.
+                                Assert.Equal(TextImageRelation.ImageBeforeText, oUC.BtnPublic.TextImageRelation)
+                                Assert.Equal(TextImageRelation.ImageBeforeText, oUC.BtnCommon.TextImageRelation)
                             End Sub)
     End Sub
 

@@ -687,6 +687,8 @@ Public Class ScreensOfPiece6Tests
                             GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
                         End Sub
         OpenTab(uc, "Loan Transaction", Sub()
+                                            ' The Transaction Type links are indented by their margin, not by padding, whose caption Mono's LinkLabel clips.
+                                            Assert.All(UiDriver.AllControls(uc).OfType(Of LinkLabel)(), Sub(l) Assert.True(l.Padding.Left = 0 AndAlso l.Left >= 18, l.Text))
                                             uc.cmbFundCode.SetMyValue("FUND01")
                                             fundAfterRefusal = CStr(uc.cmbFundCode.EditValue)
                                             ' the account typed in part is looked up
@@ -813,6 +815,8 @@ Public Class ScreensOfPiece6Tests
         ' the Reject button of the grid's row, as the grid raises its click
         Dim clickReject As Action = Sub() GetType(DevExpress.XtraEditors.Repository.RepositoryItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.btnReject, {uc.btnReject, EventArgs.Empty})
         OpenTab(uc, "Loan Approval", Sub()
+                                         ' The application list is the document filling the room the filter panels leave.
+                                         Assert.Equal({uc.panelContainer1.Right, uc.ClientSize.Width}, {uc.dpAppList.Left, uc.dpAppList.Right})
                                          uc.dtpAppStartDate.EditValue = New Date(2026, 8, 1)
                                          uc.dtpAppEndDate.EditValue = New Date(2026, 8, 5)
                                          uc.btnList.PerformClick()

@@ -137,7 +137,13 @@ Public Class ScreensOfPiece7Tests
     Public Sub FundAndBondAnalyticsOpen()
         SignIn()
         Dim fund As New ObreRo.UcRPFundAnalytics
-        OpenTab(fund, "Fund Analytics", Sub() Application.DoEvents())
+        Dim tabs As String() = Nothing
+        OpenTab(fund, "Fund Analytics", Sub()
+                                            Application.DoEvents()
+                                            tabs = Find(Of Control)(fund, "panelContainer8").Controls.OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.OfType(Of ToolStripButton)()).Select(Function(b) b.Text).ToArray()
+                                        End Sub)
+        ' The tabs read the panels' texts as the screen's code sets them.
+        Assert.Equal({"Port. Fund Simulation", "Port. Fund Prices"}, tabs)
         Assert.Empty(Messages)
         Dim bond As New ObreRo.UcRPBondAnalytics
         Dim benchmark As String = Nothing, bonds As List(Of String) = Nothing, returns As DataTable = Nothing, projected As DataRow = Nothing

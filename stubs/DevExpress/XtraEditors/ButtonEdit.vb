@@ -49,7 +49,8 @@ Namespace DevExpress.XtraEditors
                 If Not ShowsButton(b) Then Continue For
                 Dim btn As New Button() With {.Tag = b, .TabStop = False, .Margin = Padding.Empty, .Enabled = b.Enabled, .FlatStyle = FlatStyle.Flat}
                 btn.Width = If(b.Width > 0, b.Width, 20)
-                btn.Height = Math.Max(Height, 18)
+                ' Room for the glyph (Mono draws no text in a smaller button).
+                btn.Height = Math.Max(Height, 20)
                 btn.Image = b.Image
                 btn.Text = If(b.Image Is Nothing, ButtonText(b), "")
                 btn.Font = New Font(SystemFonts.DefaultFont.FontFamily, 7)
@@ -59,6 +60,13 @@ Namespace DevExpress.XtraEditors
             Next
             m_bar.Visible = m_bar.Controls.Count > 0
         End Sub
+
+        ' The screen's scaling sizes the editor, not its buttons, which keep the room for their glyphs.
+        Protected Overrides ReadOnly Property ScaleChildren As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         Private Shared Function ButtonText(b As EditorButton) As String
             If Not String.IsNullOrEmpty(b.Caption) Then Return b.Caption

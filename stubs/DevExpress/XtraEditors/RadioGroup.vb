@@ -46,7 +46,21 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        ' Lays out one radio button per item, in Properties.Columns columns (all in one row when 0).
+        ' Properties.Columns, or when 0 as many columns as the editor's height needs: the items go one
+        ' under another while they fit (a line of the font's height and 12 px each).
+        Private Function LayoutColumns() As Integer
+            If Properties.Columns > 0 Then Return Properties.Columns
+            Dim rows As Integer = Math.Max(1, Height \ (Font.Height + 12))
+            Return Math.Max(1, CInt(Math.Ceiling(Properties.Items.Count / rows)))
+        End Function
+
+        ' A new size (the designer's, or the screen's scaling) lays the items out again where their columns change.
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If Panel IsNot Nothing AndAlso Panel.Controls.Count > 0 AndAlso Panel.ColumnCount <> LayoutColumns() Then PropertiesChanged()
+        End Sub
+
+        ' Lays out one radio button per item, in LayoutColumns columns.
         Private Sub BuildButtons()
             Dim p As TableLayoutPanel = Panel
             If p Is Nothing Then Return
@@ -57,7 +71,7 @@ Namespace DevExpress.XtraEditors
                 p.ColumnStyles.Clear()
                 p.RowStyles.Clear()
                 Dim n As Integer = Properties.Items.Count
-                Dim cols As Integer = If(Properties.Columns > 0, Properties.Columns, Math.Max(1, n))
+                Dim cols As Integer = LayoutColumns()
                 Dim rows As Integer = Math.Max(1, CInt(Math.Ceiling(n / cols)))
                 p.ColumnCount = cols
                 p.RowCount = rows

@@ -16,7 +16,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Image)
                 m_button.Image = value
-                If value IsNot Nothing AndAlso m_button.TextImageRelation = TextImageRelation.Overlay Then m_button.TextImageRelation = TextImageRelation.ImageBeforeText
+                BesideText()
             End Set
         End Property
 
@@ -26,6 +26,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Object)
                 m_button.ImageList = TryCast(value, ImageList)
+                BesideText()
             End Set
         End Property
 
@@ -35,8 +36,15 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Integer)
                 m_button.ImageIndex = value
+                BesideText()
             End Set
         End Property
+
+        ' A button with an image (one of its image list, which may not be filled yet, or its own) shows it beside the text.
+        Private Sub BesideText()
+            Dim hasImage As Boolean = (m_button.ImageList IsNot Nothing AndAlso m_button.ImageIndex >= 0) OrElse m_button.Image IsNot Nothing
+            If hasImage AndAlso m_button.TextImageRelation = TextImageRelation.Overlay Then m_button.TextImageRelation = TextImageRelation.ImageBeforeText
+        End Sub
 
         Public Property Location As ImageLocation
         Public Property SvgImage As DevExpress.Utils.Svg.SvgImage

@@ -68,7 +68,8 @@ Namespace DevExpress.XtraNavBar
                         m_Layout.Controls.Add(New Label() With {.AutoSize = False, .Width = w, .Height = 2, .BorderStyle = BorderStyle.Fixed3D})
                         Continue For
                     End If
-                    Dim ll As New LinkLabel() With {.Text = link.Item.Caption, .AutoSize = False, .Width = w, .Height = 20, .Enabled = link.Item.Enabled, .Image = link.Item.SmallImage, .ImageAlign = ContentAlignment.MiddleLeft, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(18, 0, 0, 0)}
+                    ' Indented by its margin: Mono's LinkLabel clips a caption that padding moves.
+                    Dim ll As New LinkLabel() With {.Text = link.Item.Caption, .AutoSize = False, .Width = w - 18, .Height = 20, .Enabled = link.Item.Enabled, .Image = link.Item.SmallImage, .ImageAlign = ContentAlignment.MiddleLeft, .TextAlign = ContentAlignment.MiddleLeft, .Margin = New Padding(21, 3, 3, 3)}
                     AddHandler ll.LinkClicked, Sub(s, a) link.Item.PerformClick(link, Me)
                     m_Layout.Controls.Add(ll)
                 Next

@@ -33,6 +33,11 @@ Namespace DevExpress.XtraWizard
             m_Header.Controls.Add(m_Title)
             m_Buttons.Dock = DockStyle.Bottom
             m_Buttons.Height = 36
+            ' The buttons and their strip keep the size their captions need, whatever the form's scaling.
+            m_Buttons.AutoSize = True
+            For Each b In New Button() {m_Back, m_Next, m_Cancel}
+                b.AutoSize = True
+            Next
             m_Buttons.FlowDirection = FlowDirection.RightToLeft
             m_Buttons.Padding = New Padding(4)
             m_Buttons.Controls.AddRange(New Control() {m_Cancel, m_Next, m_Back})

@@ -27,6 +27,11 @@ Namespace DevExpress.XtraBars.Docking
             For Each p In RootPanels
                 p.DockManager = Me
                 If p.Parent Is Nothing Then Form.Controls.Add(p)
+                ' A panel docked as a tabbed document fills the room the other panels leave.
+                If p.DockedAsTabbedDocument Then
+                    p.Dock = DockingStyle.Fill
+                    p.BringToFront()
+                End If
             Next
             For Each p In HiddenPanels
                 p.DockManager = Me

@@ -58,6 +58,7 @@ Namespace DevExpress.XtraBars.Docking
             Set(value As String)
                 MyBase.Text = value
                 m_Caption.Text = value
+                If TypeOf Parent Is DockPanel Then Parent.PerformLayout()
             End Set
         End Property
 
@@ -145,6 +146,9 @@ Namespace DevExpress.XtraBars.Docking
                         m_Tabs.Items.Add(New ToolStripButton(child.Text, Nothing, Sub(s, e) ActiveChild = child))
                     Next
                 End If
+                For i = 0 To children.Count - 1
+                    m_Tabs.Items(i).Text = children(i).Text
+                Next
                 m_Tabs.Bounds = New Rectangle(area.Left, area.Bottom - m_Tabs.PreferredSize.Height, area.Width, m_Tabs.PreferredSize.Height)
                 area.Height -= m_Tabs.Height
                 If m_ActiveChild Is Nothing OrElse Not children.Contains(m_ActiveChild) Then m_ActiveChild = children(0)

@@ -21,8 +21,28 @@ Namespace DevExpress.XtraEditors.Controls
     End Sub
     Public Property AccessibleName As String
     Public Property Value As Object
-        Public Property Description As String = ""
-        Public Property Enabled As Boolean = True
+        Private m_description As String = ""
+        Private m_enabled As Boolean = True
+        ' A caption or Enabled changed after the items were laid out shows on the group.
+        Friend Event Changed As EventHandler
+        Public Property Description As String
+            Get
+                Return m_description
+            End Get
+            Set(value As String)
+                m_description = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Property Enabled As Boolean
+            Get
+                Return m_enabled
+            End Get
+            Set(value As Boolean)
+                m_enabled = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
         Public Property Tag As Object
         Public Overrides Function ToString() As String
             Return Description

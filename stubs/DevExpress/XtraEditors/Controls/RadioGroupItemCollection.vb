@@ -6,6 +6,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub AddRange(items As RadioGroupItem())
             For Each i As RadioGroupItem In items
                 MyBase.InsertItem(Count, i)
+                AddHandler i.Changed, AddressOf Item_Changed
             Next
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
@@ -17,6 +18,10 @@ Namespace DevExpress.XtraEditors.Controls
         End Function
         Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
             MyBase.InsertItem(index, item)
+            AddHandler item.Changed, AddressOf Item_Changed
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+        Private Sub Item_Changed(sender As Object, e As EventArgs)
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
