@@ -98,7 +98,7 @@ Public Class EquityEventScreensTests
         Dim _uc As New ObreRo.UcRPCorpEvtSplit
         Dim noCode As String() = Nothing, dividends As String() = Nothing, otherDay As String() = Nothing
         Dim unsplit As String() = Nothing, entered As String() = Nothing, readBack As String() = Nothing
-        Dim method As String = Nothing, remarks As String = Nothing
+        Dim method As String = Nothing, remarks As String = Nothing, bonus As String() = Nothing
         OpenTab(_uc, "Corporate Event Split", Sub()
                                                   Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcOriTran")
                                                   Dim splitGrid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcSplitTran")
@@ -139,8 +139,16 @@ Public Class EquityEventScreensTests
                                                   Tick(grid, handleOf("CES6D01"), "Select")
                                                   readBack = lines()
                                                   remarks = Find(Of DevExpress.XtraEditors.MemoEdit)(_uc, "mnRemarks").Text
+                                                  ' The bonus issue of that day stands whole too (its 1,000 units) and splits by units.
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbTrnCode").SetMyValue("SB")
+                                                  Press(_uc, "btnSearch")
+                                                  Tick(grid, handleOf("CES6D03"), "Select")
+                                                  bonus = lines()
+                                                  SplitOff(splitGrid, 400D, "UFV")
+                                                  bonus = bonus.Concat(lines()).ToArray()
+                                                  Press(_uc, "btnSave")
                                               End Sub)
-        Assert.Equal({"No Changes Detected!", "Record Saved!"}, Messages)
+        Assert.Equal({"No Changes Detected!", "Record Saved!", "Record Saved!"}, Messages)
         Assert.Empty(noCode)
         Assert.Empty(otherDay)
         Assert.Equal({"CES6D01", "CES6D02"}, dividends)
@@ -150,17 +158,18 @@ Public Class EquityEventScreensTests
         Assert.Equal("1", method)
         Assert.Equal(split, readBack)
         Assert.Equal("Split to two payees", remarks)
+        Assert.Equal({"_Balance 0.00 1000.00 0.00", "_Balance 0.00 600.00 0.00", "New 0.00 400.00 0.00"}, bonus)
     End Sub
 
-    ''' <summary>Adds a split line with the Insert key and enters its net proceeds in the grid.</summary>
-    Private Shared Sub SplitOff(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal netProceeds As Decimal)
+    ''' <summary>Adds a split line with the Insert key and enters its net proceeds (or the field named) in the grid.</summary>
+    Private Shared Sub SplitOff(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal value As Decimal, Optional ByVal field As String = "SCNetProceed")
         Dim table As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
         Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {New KeyEventArgs(Keys.Insert)})
         Application.DoEvents()
         view.FocusedRowHandle = view.RowCount - 1
-        Dim column As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TypeOf c.Tag Is DevExpress.XtraGrid.Columns.GridColumn AndAlso CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = "SCNetProceed")
-        table(column.Index, view.RowCount - 1).Value = netProceeds
+        Dim column As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TypeOf c.Tag Is DevExpress.XtraGrid.Columns.GridColumn AndAlso CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = field)
+        table(column.Index, view.RowCount - 1).Value = value
         Application.DoEvents()
     End Sub
 

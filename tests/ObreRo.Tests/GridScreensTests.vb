@@ -119,14 +119,14 @@ Public Class GridScreensTests
         Assert.Equal("GRIDINC001", first("txtTranID"))
         Assert.Equal("450", first("txtSCNetProceed"))
         Assert.Equal("5", first("txtGrossDividend"))
-        ' The clicked one: a USD transaction at 4, its local amounts divided back into USD.
+        ' The clicked one: a USD transaction at the store's USD/MYR rate of 1.25, its local amounts divided back into USD.
         Assert.Equal("GRIDINC002", clicked("txtTranID"))
         Assert.Equal("Interest income of Tenaga", clicked("txtRemarks"))
-        Assert.Equal("4", clicked("txtExchangeRate"))
+        Assert.Equal("1.25", clicked("txtExchangeRate"))
         Assert.Equal("1200", clicked("txtSCGrossProceed"))
         Assert.Equal("1080", clicked("txtSCNetProceed"))
-        Assert.Equal("300", clicked("txtFCGrossProceed"))
-        Assert.Equal("270", clicked("txtFCNetProceed"))
+        Assert.Equal("960", clicked("txtFCGrossProceed"))
+        Assert.Equal("864", clicked("txtFCNetProceed"))
         Assert.Equal("1200", clicked("txtSCTaxGrossProceed"))
         Assert.Equal("120", clicked("txtSCTaxAmount"))
         Assert.Equal("6", clicked("txtGrossDividend"))

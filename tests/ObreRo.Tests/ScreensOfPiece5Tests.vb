@@ -118,7 +118,8 @@ Public Class ScreensOfPiece5Tests
     ' SBL > Lending | Borrowing Transaction: Search lists the SBL parcels of every fund and security
     ' outstanding on the business date (FUND04's open lending SBLP10-01 among them, not a parcel matured
     ' by then), ZO shown as lent and ZI as borrowed, not the other transactions that carry a parcel ID
-    ' (FX deals); with the fund left blank Search lists nothing new.
+    ' (FX deals); with the fund left blank Search lists nothing new. A parcel lists the units still out: SBLPJA01
+    ' less the units returned by then, and not at all once all are returned.
     <Fact>
     Public Sub SblTransactionListShowsLendingAndBorrowingOnSearch()
         SignIn()
@@ -136,6 +137,7 @@ Public Class ScreensOfPiece5Tests
                         Assert.Equal("FUND04|Lending To", CStr(view.GetRowCellValue(parcels.IndexOf("SBLP10-01"), "qFundCode")) & "|" & CStr(view.GetRowCellValue(parcels.IndexOf("SBLP10-01"), "TranType")))
                         Assert.DoesNotContain("SBLP5-0004", parcels)
                         Assert.DoesNotContain("FXG-S5H-01", parcels)
+                        Assert.Equal("2026-01-09|0.015", CDate(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "PayDate")).ToString("yyyy-MM-dd") & "|" & CDec(view.GetRowCellValue(parcels.IndexOf("SBLP5-0001"), "TranYTM")).ToString(Globalization.CultureInfo.InvariantCulture))
 
                         AppServer.Store.Insert("BoAAAPositionTrn", "ParcelID", "SBLP5-0003", "qFundCode", "FUND02", "qStockCode", "5347", "qTrnCode", "ZO", "TradeDate", bizDate)
                         Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("")
@@ -144,8 +146,17 @@ Public Class ScreensOfPiece5Tests
                         Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbFundCode").SetMyValue("ALL")
                         Press(UC, "BtnSearch")
                         Assert.Contains("SBLP5-0003", ShownIn(view, "ParcelID"))
+
+                        AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", "SBM5-T1", "qMasterID", "SBLMJA-01", "qProductType", "SBL", "qTrnCode", "ZM", "TradeDate", bizDate, "UnitFaceValue", -5000)
+                        Press(UC, "BtnSearch")
+                        Assert.Equal(-15000D, CDec(view.GetRowCellValue(ShownIn(view, "ParcelID").IndexOf("SBLPJA01"), "UnitFaceValue")))
+                        AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", "SBM5-T2", "qMasterID", "SBLMJA-01", "qProductType", "SBL", "qTrnCode", "ZM", "TradeDate", bizDate, "UnitFaceValue", -15000)
+                        Press(UC, "BtnSearch")
+                        Assert.DoesNotContain("SBLPJA01", ShownIn(view, "ParcelID"))
                     End Sub)
         Finally
+            AppServer.Store.Delete("BoAAAPositionTrn", "qEventTrxID", "SBM5-T1")
+            AppServer.Store.Delete("BoAAAPositionTrn", "qEventTrxID", "SBM5-T2")
             AppServer.Store.Delete("BoAAAPositionTrn", "ParcelID", "SBLP5-0003")
             AppServer.Store.Delete("BoAAAPositionTrn", "ParcelID", "SBLP5-0004")
         End Try

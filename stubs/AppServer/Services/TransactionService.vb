@@ -177,12 +177,19 @@ Namespace Services
 
         Public Function GetBoAAAPositionTrn_SBL_Outstanding(ByVal GetBoBizDate As Date, ByVal SecCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetBoAAAPositionTrn_SBL_Outstanding
             ' The lending and borrowing parcels outstanding on the business date: the lending (ZO) and borrowing (ZI)
-            ' transactions that carry a parcel ID, traded by that date and not matured by it, less those reversed.
+            ' transactions that carry a parcel ID, traded by that date and not matured by it, less those reversed, each
+            ' with its units less those recalled or returned by then (its SBL position's ZM, as ExecuteSBLMaturity books
+            ' them); a parcel returned in full is no longer out.
             Dim result As DsProGenBo.BoAAAPositionTrnDataTable = ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qStockCode", KeyOrAll(SecCode), "qFundCode", KeyOrAll(FundCode))
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
                 If Not result.Columns.Contains("ParcelID") OrElse String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) OrElse Not {"ZO", "ZI"}.Contains(If(Text(row("qTrnCode")), "").Trim().ToUpper()) Then row.Delete() : Continue For
                 If result.Columns.Contains("ReversalFlag") AndAlso {"1", "true"}.Contains(If(Text(row("ReversalFlag")), "").Trim().ToLower()) Then row.Delete() : Continue For
-                If Not InRange(row, "TradeDate", Date.MinValue, GetBoBizDate) OrElse InRange(row, "MaturityDate", Date.MinValue, GetBoBizDate) Then row.Delete()
+                If Not InRange(row, "TradeDate", Date.MinValue, GetBoBizDate) OrElse InRange(row, "MaturityDate", Date.MinValue, GetBoBizDate) Then row.Delete() : Continue For
+                Dim masterID As String = Desc("qMasterID", "BoAAAPositionMstHst", "ParcelID", row("ParcelID"), "AND qProductType = 'SBL'")
+                Dim matured As Decimal = Table("BoAAAPositionTrn").Select().Where(Function(r) Matches(r, {"qMasterID", masterID, "qProductType", "SBL", "qTrnCode", "ZM"}) AndAlso InRange(r, "TradeDate", Date.MinValue, GetBoBizDate)).Sum(Function(r) CDec(Math.Abs(Num(r("UnitFaceValue")))))
+                If matured = 0 Then Continue For
+                Dim units As Decimal = CDec(Num(row("UnitFaceValue")))
+                If Math.Abs(units) <= matured Then row.Delete() Else row("UnitFaceValue") = units - Math.Sign(units) * matured
             Next
             result.AcceptChanges()
             Return result
