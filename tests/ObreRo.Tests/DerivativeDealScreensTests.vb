@@ -43,15 +43,17 @@ Public Class DerivativeDealScreensTests
 
     ' DERIVATIVE > Derivative Event View: the same screen opened to look only: Enquiry lists the
     ' events, and the panel of dates, fee and event buttons is hidden; the Stock look-up lists the
-    ' master derivative holdings and a fund group narrows the list.
+    ' master derivative holdings and a fund group narrows the list. The list's columns open at their
+    ' designer's widths.
     <Fact>
     Public Sub DerivativeEventViewListsEventsWithoutTheExecutePanel()
         SignIn()
         Dim uc As New ObreRo.UcRPDEVEventMngt
         uc.set_Flag(True)
-        Dim listed As List(Of String) = Nothing, panelShown As Boolean = True, buttonShown As Boolean = True
+        Dim listed As List(Of String) = Nothing, panelShown As Boolean = True, buttonShown As Boolean = True, fundCodeWidth As Integer
         Dim stocks As List(Of String) = Nothing, ofGroup As List(Of String) = Nothing
         OpenTab(uc, "Derivative Event View", Sub()
+                                                 fundCodeWidth = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt").Controls.OfType(Of DataGridView)().First().Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).Name = "gccFundCode").Width
                                                  Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbAgentCode").EditValue = "AGT01"
                                                  Press(uc, "btnEnquiry")
                                                  listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt"), "qStockCode")
@@ -71,6 +73,8 @@ Public Class DerivativeDealScreensTests
         Assert.Equal({"FUND03"}, ofGroup.ToArray())
         Assert.False(panelShown)
         Assert.False(buttonShown)
+        ' The grid's columns keep their designer's widths (it does not fit them to its own width).
+        Assert.Equal(111, fundCodeWidth)
     End Sub
 
     ' PORTFOLIO > Shariah Reclassification Upload: Upload without the SC or Index picked is refused;

@@ -238,6 +238,9 @@ Public Class ScreensOfPiece3Tests
             OpenTabCheckingLoad(oUC, "Company", Sub()
                                     Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
                                     Assert.Contains("FDR", ListedIn(grid._Grid, "qCompanyID"))
+                                    ' The two columns, added at 100 each, share the list's width alike.
+                                    Dim drawn = grid._Grid.Controls.OfType(Of DataGridView)().First().Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Width).ToArray()
+                                    Assert.True(drawn.Length = 2 AndAlso Math.Abs(drawn(0) - drawn(1)) <= 1, String.Join(",", drawn))
                                     Dim refusedOn As String = Nothing, finishedOn As String = Nothing
                                     WhenShown(Of FormCompanyWizard)(Sub(f)
                                                                         Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")

@@ -161,7 +161,8 @@ Public Class ScreensOfPiece5Tests
 
     ' SBL > Lending | Borrowing Transaction, New and Edit: a lending beyond the dealer's SBL limit
     ' (100,000) is refused and its units set back to 0; within it the parcel is booked and listed
-    ' as lent; edited, the parcel is reversed and booked again with the new units, listed in its place.
+    ' as lent; edited from its row's Edit button, the parcel is reversed and booked again with the new
+    ' units, listed in its place.
     <Fact>
     Public Sub SblTransactionEnteredWithinTheLimitAndEditedIsListedAgain()
         SignIn()
@@ -188,15 +189,14 @@ Public Class ScreensOfPiece5Tests
                     listedFirst = dt.Select("qCPCode = 'CLA01' AND qStockCode = '6888'").Single()
                     firstParcel = CStr(listedFirst("ParcelID"))
 
-                    FocusRow(view, "ParcelID", firstParcel)
                     WhenShown(Of FormSBLTransaction)(Sub(f)
                                                          shownForEdit = Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtUnit").Text & "|" & Find(Of DevExpress.XtraEditors.LookUpEdit)(f, "cmbCP").Text & "|" & Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtLendingFeeRate").Text
                                                          EnterUnits(f, "90000")
                                                          Answers.Enqueue(DialogResult.Yes)
                                                          Press(f, "btnSave")
                                                      End Sub)
-                    Dim action = CType(view.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
-                    GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonPressed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(action, New Object() {action, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(action.Buttons(2))})
+                    ' Edit is the second of the row cell's shown buttons (Reverse and Edit, 100 px each)
+                    ClickCell(view, ShownIn(view, "ParcelID").IndexOf(firstParcel), view.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().First(Function(c) TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit), 150)
                     dt = CType(Find(Of GridControl)(UC, "GridSecLending").DataSource, DataTable)
                     For Each row As DataRow In dt.Select("qCPCode = 'CLA01' AND qStockCode = '6888'")
                         listedAfterEdit.Add(CStr(row("ParcelID")) & "|" & CStr(row("TranType")) & "|" & CDec(row("UnitFaceValue")).ToString("0"))

@@ -613,16 +613,15 @@ Public Class ScreensOfPiece8Tests
         Assert.Equal(-100.46D, Convert.ToDecimal(legs(1)("TranUnit")))
         Assert.Equal(Convert.ToString(legs(0)("qUTFGroupID")), Convert.ToString(legs(1)("qUTFGroupID")))
 
-        ' The switch is listed with its status; its Edit loads it whole, and Update rewrites its two legs;
-        ' its Cancel cancels those two legs and no other UTF trade, and the switch is listed cancelled.
+        ' The switch is listed with its status; a click on the left of its row's Edit cell, its Edit button,
+        ' loads it whole, and Update rewrites its two legs; a click on the right, its Cancel button, cancels
+        ' those two legs and no other UTF trade, and the switch is listed cancelled.
         Dim others = Function() StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) <> fund).Select(Function(r) Convert.ToString(r("qUTFTrnID")) & "/" & Convert.ToString(r("Uploaded"))).ToArray()
         Dim before As String() = others()
         Dim statuses = Function(view As Views.Grid.GridView) CType(view.GridControl.DataSource, DataTable).Select("qFundCode = '" & fund & "'").Select(Function(r) Convert.ToString(r("StatusDesc"))).ToArray()
-        Dim clickRowButton = Sub(view As Views.Grid.GridView, index As Integer)
+        Dim clickRowButton = Sub(view As Views.Grid.GridView, x As Integer)
                                  Dim rows = CType(view.GridControl.DataSource, DataTable)
-                                 view.FocusedRowHandle = view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qFundCode = '" & fund & "' AND qTrnCode = 'UO'")(0)))
-                                 Dim buttons = CType(view.Columns("Edit").ColumnEdit, Repository.RepositoryItemButtonEdit)
-                                 GetType(Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(buttons, New Object() {buttons, New Controls.ButtonPressedEventArgs(buttons.Buttons(index))})
+                                 ClickCell(view, view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qFundCode = '" & fund & "' AND qTrnCode = 'UO'")(0))), view.Columns("Edit"), x)
                              End Sub
         Dim listedBefore As String() = Nothing, loaded As Object() = Nothing, loadMessages As String() = Nothing, listedAfter As String() = Nothing
         Dim ucEdit As New UcUTFFundSwitch
@@ -630,14 +629,14 @@ Public Class ScreensOfPiece8Tests
                                               Dim view = ViewOf(ucEdit, "GridControlFundSwitch")
                                               listedBefore = statuses(view)
                                               Messages.Clear()
-                                              clickRowButton(view, 0)
+                                              clickRowButton(view, 25)
                                               loadMessages = Messages.ToArray()
                                               loaded = {Calc(ucEdit, "CalcEditUnitFrom").Value, Calc(ucEdit, "CalcEditUnitTo").Value, Find(Of Control)(ucEdit, "btnSave").Text}
                                               Calc(ucEdit, "CalcEditUnitFrom").Value = 60D
                                               Answers.Enqueue(DialogResult.OK)
                                               Press(ucEdit, "btnSave")
                                               Answers.Enqueue(DialogResult.OK)
-                                              clickRowButton(view, 1)
+                                              clickRowButton(view, 75)
                                               listedAfter = statuses(view)
                                           End Sub)
         Assert.Equal({"Pending", "Pending"}, listedBefore)

@@ -158,10 +158,22 @@ Public Module UiDriver
                                       Dim nameBox As ComboBox = AllControls(open).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                                       Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) {"Save", "Open"}.Contains(b.Text.Replace("&", "")))
                                       If nameBox Is Nothing OrElse okButton Is Nothing Then Continue For
+                                      ' The chooser lists its folder, then makes thumbnails of the images there on a thread that
+                                      ' holds a lock while it waits for this window's thread; closed then, it waits for that lock
+                                      ' for ever. So the choice is made once the folder is listed, holding that lock.
+                                      Dim view As Control = AllControls(open).First(Function(c) c.GetType().Name = "MWFFileView")
+                                      Dim thumbnails As Object = view.GetType().GetField("thumbCreator", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(view)
+                                      If thumbnails Is Nothing Then Continue For
+                                      Dim busy As Object = thumbnails.GetType().GetField("lockobject", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(thumbnails)
+                                      If Not Threading.Monitor.TryEnter(busy) Then Continue For
                                       poll.Stop()
-                                      ' A full path, so that the folder the chooser remembers for the next one is one too.
-                                      nameBox.Text = IO.Path.GetFullPath(path)
-                                      okButton.PerformClick()
+                                      Try
+                                          ' A full path, so that the folder the chooser remembers for the next one is one too.
+                                          nameBox.Text = IO.Path.GetFullPath(path)
+                                          okButton.PerformClick()
+                                      Finally
+                                          Threading.Monitor.Exit(busy)
+                                      End Try
                                       Return
                                   Next
                               End Sub
@@ -297,6 +309,15 @@ Public Module UiDriver
     Public Function ViewOf(ByVal root As Control, ByVal gridName As String) As DevExpress.XtraGrid.Views.Grid.GridView
         Return CType(Find(Of DevExpress.XtraGrid.GridControl)(root, gridName).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
     End Function
+
+    ''' <summary>Clicks the view's cell of that row and column with the left mouse button, x pixels from the
+    ''' cell's left edge (mid height), as the grid reports a click.</summary>
+    Public Sub ClickCell(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal rowHandle As Integer, ByVal column As DevExpress.XtraGrid.Columns.GridColumn, ByVal x As Integer)
+        Dim table As DataGridView = view.GridControl.Controls.OfType(Of DataGridView)().First()
+        Dim cell As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is column)
+        Dim e As New DataGridViewCellMouseEventArgs(cell.Index, rowHandle, x, table.Rows(rowHandle).Height \ 2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(table, {e})
+    End Sub
 
     ''' <summary>The values of the field in the rows the view shows, in its order, as text.</summary>
     Public Function ShownIn(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String) As List(Of String)

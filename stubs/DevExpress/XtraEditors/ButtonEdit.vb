@@ -60,7 +60,7 @@ Namespace DevExpress.XtraEditors
             m_bar.Visible = m_bar.Controls.Count > 0
         End Sub
 
-        Private Shared Function ButtonText(b As EditorButton) As String
+        Friend Shared Function ButtonText(b As EditorButton) As String
             If Not String.IsNullOrEmpty(b.Caption) Then Return b.Caption
             Select Case b.Kind
                 Case ButtonPredefines.Ellipsis : Return "..."

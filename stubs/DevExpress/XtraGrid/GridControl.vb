@@ -96,7 +96,8 @@ Namespace DevExpress.XtraGrid
                                        End Sub
             AddHandler Grid.ColumnWidthChanged, Sub(s, e)
                                                     Dim c As DevExpress.XtraGrid.Columns.GridColumn = TryCast(e.Column.Tag, DevExpress.XtraGrid.Columns.GridColumn)
-                                                    If c IsNot Nothing Then c.WidthRaw = e.Column.Width
+                                                    ' a width the grid works out to fill its own width is not the column's
+                                                    If c IsNot Nothing AndAlso Grid.AutoSizeColumnsMode <> DataGridViewAutoSizeColumnsMode.Fill Then c.WidthRaw = e.Column.Width
                                                 End Sub
         End Sub
 

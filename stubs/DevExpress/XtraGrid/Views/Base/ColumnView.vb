@@ -1058,6 +1058,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Try
                 If g.IsCurrentCellInEditMode Then g.CancelEdit()
                 g.Columns.Clear()
+                ' the columns come in at their own widths; the view's options then say whether they fill the grid
+                g.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 If IsCheckBoxSelect() Then
                     Dim sc As New DataGridViewCheckBoxColumn() With {.HeaderText = "", .Width = 24, .FillWeight = 2.4F, .Name = "__select", .SortMode = DataGridViewColumnSortMode.NotSortable}
                     g.Columns.Add(sc)
@@ -1387,18 +1389,57 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub Grid_CellMouseClick(e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 Then Return
+            ' the row clicked is the focused one, also where the grid did not hold the keyboard focus
+            FocusedRowHandle = e.RowIndex
             Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
             Dim c As GridColumn = ColumnOf(e.ColumnIndex)
             Dim a As New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(me2, e.RowIndex) With {.Column = c}
             RaiseEvent RowClick(Me, a)
             Dim button As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit = If(c Is Nothing, Nothing, TryCast(GetCellEditor(e.RowIndex, c), DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit))
             If button IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not DevExpress.XtraGrid.GridCellPopupEditor.EditsItem(button) AndAlso button.Buttons.Count > 0 AndAlso TypeOf button IsNot DevExpress.XtraEditors.Repository.RepositoryItemDateEdit Then
-                Dim bp As New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(button.Buttons(0))
+                ' the button under the mouse; a cell showing one button (or none drawn) runs it wherever it is clicked
+                Dim shown = CellButtons(button, New System.Drawing.Rectangle(0, 0, GridControl.Grid.Columns(e.ColumnIndex).Width, GridControl.Grid.Rows(e.RowIndex).Height))
+                Dim pressed As DevExpress.XtraEditors.Controls.EditorButton = If(shown.FirstOrDefault(Function(b) b.Value.Contains(e.X, e.Y)).Key, If(shown.Count = 1, shown(0).Key, If(shown.Count = 0, button.Buttons(0), Nothing)))
+                If pressed Is Nothing Then Return
+                Dim bp As New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(pressed)
                 button.RaiseButtonPressed(button, bp)
                 button.RaiseButtonClick(button, bp)
                 button.RaiseClick(button, EventArgs.Empty)
             End If
         End Sub
+
+        ''' The shown buttons of a cell whose editor is a button edit (none for other editors).
+        Private Shared Function ShownButtons(item As DevExpress.XtraEditors.Repository.RepositoryItem) As List(Of DevExpress.XtraEditors.Controls.EditorButton)
+            If item Is Nothing OrElse item.GetType() IsNot GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit) Then Return New List(Of DevExpress.XtraEditors.Controls.EditorButton)
+            Return DirectCast(item, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().Where(Function(b) b.Visible).ToList()
+        End Function
+
+        ''' A button's width in a cell: its own, 20 where it has none.
+        Private Shared Function ButtonWidth(b As DevExpress.XtraEditors.Controls.EditorButton) As Integer
+            Return If(b.Width > 0, b.Width, 20)
+        End Function
+
+        Friend Shared Function ButtonsWidth(item As DevExpress.XtraEditors.Repository.RepositoryItem) As Integer
+            Return ShownButtons(item).Sum(Function(b) ButtonWidth(b))
+        End Function
+
+        ''' Where a button edit's shown buttons stand in a cell, side by side: those on the left from its left edge,
+        ''' the others up to its right edge, each at its width, all narrowed alike where they don't fit.
+        Friend Shared Function CellButtons(item As DevExpress.XtraEditors.Repository.RepositoryItem, bounds As System.Drawing.Rectangle) As List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, System.Drawing.Rectangle))
+            Dim result As New List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, System.Drawing.Rectangle))
+            Dim shown As List(Of DevExpress.XtraEditors.Controls.EditorButton) = ShownButtons(item)
+            If shown.Count = 0 Then Return result
+            Dim scale As Double = Math.Min(1.0, bounds.Width / ButtonsWidth(item))
+            Dim x As Integer = bounds.Left
+            Dim rightStart As Integer = bounds.Right - CInt(shown.Where(Function(b) Not b.IsLeft).Sum(Function(b) ButtonWidth(b)) * scale)
+            For Each b In shown.OrderBy(Function(s) If(s.IsLeft, 0, 1))
+                If Not b.IsLeft Then x = Math.Max(x, rightStart)
+                Dim w As Integer = CInt(ButtonWidth(b) * scale)
+                result.Add(New KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, System.Drawing.Rectangle)(b, New System.Drawing.Rectangle(x, bounds.Top, w, bounds.Height)))
+                x += w
+            Next
+            Return result
+        End Function
 
         Friend Sub Grid_ColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
             If e.Button <> MouseButtons.Left Then Return
@@ -1518,6 +1559,15 @@ Namespace DevExpress.XtraGrid.Views.Base
                     e.PaintBackground(e.CellBounds, False)
                     TextRenderer.DrawText(e.Graphics, ri.Info.DisplayText, e.CellStyle.Font, e.CellBounds, e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Right)
                 End If
+                e.Handled = True
+                Return
+            End If
+            Dim buttons = If(IsValidRowHandle(e.RowIndex) AndAlso ColumnOf(e.ColumnIndex) IsNot Nothing, CellButtons(GetCellEditor(e.RowIndex, ColumnOf(e.ColumnIndex)), e.CellBounds), Nothing)
+            If buttons IsNot Nothing AndAlso buttons.Count > 0 Then
+                e.Paint(e.CellBounds, DataGridViewPaintParts.All)
+                For Each b In buttons
+                    ButtonRenderer.DrawButton(e.Graphics, b.Value, DevExpress.XtraEditors.ButtonEdit.ButtonText(b.Key), e.CellStyle.Font, False, VisualStyles.PushButtonState.Normal)
+                Next
                 e.Handled = True
                 Return
             End If

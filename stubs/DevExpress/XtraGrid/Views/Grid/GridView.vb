@@ -138,6 +138,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If GridControl Is Nothing OrElse GridControl.MainView IsNot Me OrElse OptionsView.ColumnAutoWidth Then Return
             Try
                 GridControl.Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+                ' a cell's buttons are part of what it shows
+                For Each dc As DataGridViewColumn In GridControl.Grid.Columns
+                    If TypeOf dc.Tag Is GridColumn Then dc.Width = Math.Max(dc.Width, ButtonsWidth(DirectCast(dc.Tag, GridColumn).ColumnEdit))
+                Next
             Catch ex As InvalidOperationException
             End Try
         End Sub
