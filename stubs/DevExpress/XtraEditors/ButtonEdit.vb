@@ -68,7 +68,7 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Private Shared Function ButtonText(b As EditorButton) As String
+        Friend Shared Function ButtonText(b As EditorButton) As String
             If Not String.IsNullOrEmpty(b.Caption) Then Return b.Caption
             Select Case b.Kind
                 Case ButtonPredefines.Ellipsis : Return "..."
