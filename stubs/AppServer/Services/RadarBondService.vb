@@ -187,7 +187,7 @@ Namespace Services
         ''' <summary>Counting back from maturity: the coupons left, the days from the previous coupon to
         ''' settlement, the days of that coupon period and the days from settlement to the next coupon (and
         ''' the previous and next coupon dates).</summary>
-        Private Shared Sub CouponPeriod(ByVal settle As Date, ByVal maturity As Date, ByVal frequency As Integer, ByVal basis As Integer, ByRef coupons As Integer, ByRef run As Double, ByRef period As Double, ByRef toNext As Double, Optional ByRef lastCouponDate As Date = Nothing, Optional ByRef nextCouponDate As Date = Nothing)
+        Friend Shared Sub CouponPeriod(ByVal settle As Date, ByVal maturity As Date, ByVal frequency As Integer, ByVal basis As Integer, ByRef coupons As Integer, ByRef run As Double, ByRef period As Double, ByRef toNext As Double, Optional ByRef lastCouponDate As Date = Nothing, Optional ByRef nextCouponDate As Date = Nothing)
             Dim nextCoupon As Date = maturity, lastCoupon As Date = maturity
             coupons = 0
             Do

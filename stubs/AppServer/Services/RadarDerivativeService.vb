@@ -171,7 +171,7 @@ Namespace Services
 
         ''' <summary>
         ''' A bond's (aaBndSecurityPdf) measures on the date at the clean price (per 100 of face): the interest accrued on
-        ''' 100 of face (GetBndAccrInterest, from its last coupon date), the yield of the price (GetBondYield), and at that
+        ''' 100 of face (GetBndAccrInterest, from its last coupon date counted back from maturity, as CouponPeriod counts it), the yield of the price (GetBondYield), and at that
         ''' yield the modified duration and convexity, from its price (GetBondPrice) a basis point either side over the
         ''' price with interest; all 0 where it has matured or the price is none.
         ''' </summary>
@@ -181,8 +181,10 @@ Namespace Services
             Dim frequency As Integer = CInt(Num(bond("Frequency"))), basis As Integer = CInt(Num(bond("ExcelBasis")))
             Dim coupon As Decimal = CDec(Num(bond("Coupon")))
             accrued = 0 : yield = 0 : duration = 0 : convexity = 0
-            If price <= 0 OrElse onDate >= maturity Then Return
-            accrued = bonds.GetBndAccrInterest(onDate, CDate(ToType(bond("LCD"), GetType(Date))), CDate(ToType(bond("NCD"), GetType(Date))), coupon, frequency, basis, 0, 0, maturity, Nothing, Nothing)
+            If price <= 0 OrElse frequency <= 0 OrElse onDate >= maturity Then Return
+            Dim coupons As Integer, run, period, toNext As Double, lastCoupon, nextCoupon As Date
+            RadarBondService.CouponPeriod(onDate, maturity, frequency, basis, coupons, run, period, toNext, lastCoupon, nextCoupon)
+            accrued = bonds.GetBndAccrInterest(onDate, lastCoupon, nextCoupon, coupon, frequency, basis, 0, 0, maturity, Nothing, Nothing)
             yield = bonds.GetBondYield(onDate, maturity, frequency, basis, coupon, CDec(price), False)
             Dim at = Function(y As Double) bonds.GetBondPrice(onDate, maturity, Text(frequency), Text(basis), Text(coupon), Text(y), False, onDate)
             duration = (at(yield - 0.0001) - at(yield + 0.0001)) / 0.0002 / (price + accrued)

@@ -1399,7 +1399,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If button IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not DevExpress.XtraGrid.GridCellPopupEditor.EditsItem(button) AndAlso button.Buttons.Count > 0 AndAlso TypeOf button IsNot DevExpress.XtraEditors.Repository.RepositoryItemDateEdit Then
                 ' the button under the mouse; a cell showing one button (or none drawn) runs it wherever it is clicked
                 Dim shown = CellButtons(button, New System.Drawing.Rectangle(0, 0, GridControl.Grid.Columns(e.ColumnIndex).Width, GridControl.Grid.Rows(e.RowIndex).Height))
-                Dim pressed As DevExpress.XtraEditors.Controls.EditorButton = If(shown.FirstOrDefault(Function(b) b.Value.Contains(e.X, e.Y)).Key, If(shown.Count = 1, shown(0).Key, If(shown.Count = 0, button.Buttons(0), Nothing)))
+                Dim pressed As DevExpress.XtraEditors.Controls.EditorButton = If(shown.Count = 0, button.Buttons(0), If(shown.Count = 1, shown(0).Key, shown.FirstOrDefault(Function(b) b.Value.Contains(e.X, e.Y)).Key))
                 If pressed Is Nothing Then Return
                 Dim bp As New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(pressed)
                 button.RaiseButtonPressed(button, bp)
