@@ -861,6 +861,7 @@ Public Class ScreensOfPiece6Tests
         Dim approvedListed As List(Of String) = Nothing
         Dim dialogCode As String = Nothing
         Dim editedFreq As Integer = -1
+        Dim cutOff As List(Of String) = Nothing
         ' the button cell of the application's row, clicked as the user clicks it
         Dim clickCell As Action(Of String) = Sub(caption)
                                                  Dim rows As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc.gcLoanApp), DataGridView)
@@ -875,6 +876,8 @@ Public Class ScreensOfPiece6Tests
                                          uc.btnList.PerformClick()
                                          WhenShown(Of FormRLAppApproval)(Sub(f)
                                                                              dialogCode = f.txtLoanAccCode.Text
+                                                                             ' every field lies whole in its panel, as each panel in the scaled layout
+                                                                             cutOff = AllControls(f.lcLoanApproval).Where(Function(c) c.Visible AndAlso Not c.Parent.ClientRectangle.Contains(c.Bounds)).Select(Function(c) c.Name & " " & c.Bounds.ToString()).ToList()
                                                                              f.txtLoanName.Text = "Warehouse term loan"
                                                                              f.txtLoanKind.Text = "Term"
                                                                              f.txtLoanStructure.Text = "Bullet"
@@ -907,6 +910,7 @@ Public Class ScreensOfPiece6Tests
                                          clickCell(MainMdl.MYLanguage.Col_Edit)
                                      End Sub)
         Assert.Equal(code, dialogCode)
+        Assert.Empty(cutOff)
         Assert.DoesNotContain(code, pendingAfter)
         Assert.Contains(code, approvedListed)
         Assert.Equal("A", CStr(apps.Select("qLoanAccCode = '" & code & "'")(0)("Status")))

@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress WinForms suite: DevExpress.XtraLayout.ColumnDefinition (kept; items keep their designed bounds).
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraLayout.ColumnDefinition (kept; items keep their designed bounds, stretched with the root group).
 Imports System.Windows.Forms
 
 Namespace DevExpress.XtraLayout
