@@ -248,35 +248,45 @@ Public Class PricingAndCashServiceScreensTests
     End Sub
 
     ' CASH > Non-Omnibus Placement, Settlement: the placements of the currency maturing are listed (not
-    ' those of another currency); two are settled, one with its interest adjusted (confirmed), the
-    ' adjusted income is stored and Load All lists both as settled.
+    ' those of another currency), a placement saved in Cash Deal Entry maturing that day among them; three
+    ' are settled, one with its interest adjusted (confirmed), the adjusted income is stored and Load All
+    ' lists the three as settled.
     <Fact>
     Public Sub MaturingPlacementsAreSettledAndListedAsSettled()
         SignIn()
         Dim uc As New UcRCBoCashPlacement()
         Dim maturing As List(Of String) = Nothing
         Dim reloaded As DataTable = Nothing
-        WhileSamplePlacementsMatureToday(Sub() OpenTab(uc, "Non-Omnibus Placement", Sub()
-                                                 uc.CmbCurrency.SetMyValue("MYR")
-                                                 Press(uc, "btnLoadAll")
-                                                 maturing = ListedIn(uc.grdCshTrn, "qEventTrxID")
-                                                 Dim rowOf = Function(id As String) Enumerable.Range(0, uc.GridView1.RowCount).First(Function(i) CStr(uc.GridView1.GetRowCellValue(i, "qEventTrxID")) = id)
-                                                 uc.GridView1.SetRowCellValue(rowOf("PLSNO01"), "Selection", True)
-                                                 uc.GridView1.SetRowCellValue(rowOf("PLSNO01"), "TranIncomeAdj", 150)
-                                                 uc.GridView1.SetRowCellValue(rowOf("PLSNO02"), "Selection", True)
-                                                 Answers.Enqueue(DialogResult.Yes)
-                                                 Press(uc, "btnSettlement")
-                                                 Press(uc, "btnLoadAll")
-                                                 reloaded = CType(uc.grdCshTrn.DataSource, DataTable)
-                                             End Sub))
+        Dim dealt As String = "PLD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", dealt, "qTrnCode", "FP", "qFundCode", "FUND01", "qStockCode", "FDP*MYR*CPP5", "qCPCode", "CPP5", "SettCurrency", "MYR", "qBankAccNo", "BANKAC01",
+                               "TradeDate", AppServer.Calendar.BizDate(0, 0).AddDays(-16), "MaturityDate", AppServer.Calendar.BizDate(0, 0), "TranYTM", 0.03, "UnitFaceValue", 200000, "Interest", 0, "CshTrnAccruedValuation", 0)
+        Try
+            WhileSamplePlacementsMatureToday(Sub() OpenTab(uc, "Non-Omnibus Placement", Sub()
+                                                     uc.CmbCurrency.SetMyValue("MYR")
+                                                     Press(uc, "btnLoadAll")
+                                                     maturing = ListedIn(uc.grdCshTrn, "qEventTrxID")
+                                                     Dim rowOf = Function(id As String) Enumerable.Range(0, uc.GridView1.RowCount).First(Function(i) CStr(uc.GridView1.GetRowCellValue(i, "qEventTrxID")) = id)
+                                                     uc.GridView1.SetRowCellValue(rowOf("PLSNO01"), "Selection", True)
+                                                     uc.GridView1.SetRowCellValue(rowOf("PLSNO01"), "TranIncomeAdj", 150)
+                                                     uc.GridView1.SetRowCellValue(rowOf("PLSNO02"), "Selection", True)
+                                                     uc.GridView1.SetRowCellValue(rowOf(dealt), "Selection", True)
+                                                     Answers.Enqueue(DialogResult.Yes)
+                                                     Press(uc, "btnSettlement")
+                                                     Press(uc, "btnLoadAll")
+                                                     reloaded = CType(uc.grdCshTrn.DataSource, DataTable)
+                                                 End Sub))
+        Finally
+            AppServer.Store.Delete("BoCshEventTrn", "qEventTrxID", dealt)
+        End Try
         Assert.Contains("PLSNO01", maturing)
         Assert.Contains("PLSNO02", maturing)
         Assert.DoesNotContain("PLSNO03", maturing)
         Assert.Contains(MainMdl.MYLanguage.Str_MsgConfirmSettle & "PLSNO01, Amount : " & 1000150.0.ToString("N"), Messages)
-        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "2" & MainMdl.MYLanguage.Str_MsgSettledSuccessful, Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "3" & MainMdl.MYLanguage.Str_MsgSettledSuccessful, Messages)
         Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "1" & MainMdl.MYLanguage.Str_MsgInterestAdjustSuccessful, Messages)
         Assert.True(CBool(reloaded.Select("qEventTrxID = 'PLSNO01'")(0)("Settled")))
         Assert.True(CBool(reloaded.Select("qEventTrxID = 'PLSNO02'")(0)("Settled")))
+        Assert.True(CBool(reloaded.Select("qEventTrxID = '" & dealt & "'")(0)("Settled")))
         Dim income As DataRow = AppServer.Store.Table("BoAAAPositionTrn").Select("qEventTrxID = 'PLSNO01'").Single()
         Assert.Equal(-150D, CDec(income("TranIncome")))
         Assert.Equal(1000150D, CDec(income("SCNetProceed")))

@@ -11,7 +11,7 @@ Public Class ServerOperationsBTests
     End Function
 
     ' PORTFOLIO > Edit Reversal Date: a transaction and a settlement ticked take the reversal date entered,
-    ' and list with it again; a settlement is listed on its accounting date only.
+    ' and list with it again; a settlement is listed on its accounting date only, a transaction on its trade date.
     <Fact>
     Public Sub EditReversalDateStoresTheDateOfATransactionAndASettlementTicked()
         SignIn()
@@ -21,7 +21,7 @@ Public Class ServerOperationsBTests
         AppServer.Store.Insert("pBoAAASettTran", "qSettleID", "RVS" & key, "qEventTrxID", "RVT" & key, "qFundCode", "FUND01", "qStockCode", "1155", "qProductType", "EQT", "qTrnCode", "SP", "SettleDate", bizDate, "AccDate", bizDate, "RevDate", New Date(2026, 12, 31), "SettleAmt", 1000)
         AppServer.Store.Insert("pBoAAASettTran", "qSettleID", "RVW" & key, "qEventTrxID", "RVT" & key, "qFundCode", "FUND01", "qStockCode", "1155", "qProductType", "EQT", "qTrnCode", "SP", "SettleDate", bizDate.AddDays(-7), "AccDate", bizDate.AddDays(-7), "SettleAmt", 400)
         Dim _uc As New ObreRo.UcRPEditRevDate
-        Dim tranAgain As Object = Nothing, settAgain As Object = Nothing, weekBefore As Integer = -1, onItsDay As Integer = -1
+        Dim tranAgain As Object = Nothing, settAgain As Object = Nothing, weekBefore As Integer = -1, onItsDay As Integer = -1, tranOnWeekBefore As Integer = 0
         ' Saving starts the screen afresh (transactions), so the kind is chosen before each listing.
         Dim list = Sub(kind As Integer)
                        Find(Of DevExpress.XtraEditors.ComboBoxEdit)(_uc, "CmbAction").SelectedIndex = kind
@@ -49,12 +49,15 @@ Public Class ServerOperationsBTests
                                                        Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpDate").DateTime = bizDate.AddDays(-7)
                                                        list(1)
                                                        onItsDay = RowOf(ViewOf(_uc, "gcTranList"), "qSettleID", "RVW" & key)
+                                                       list(0)
+                                                       tranOnWeekBefore = RowOf(ViewOf(_uc, "gcTranList"), "qEventTrxID", "RVT" & key)
                                                    End Sub)
         Assert.Equal(2, Messages.Where(Function(m) m = "1" & MainMdl.MYLanguage.Str_RevDate).Count())
         Assert.Equal(New Date(2027, 3, 2), CDate(tranAgain))
         Assert.Equal(New Date(2027, 3, 2), CDate(settAgain))
         Assert.Equal(-1, weekBefore)
         Assert.NotEqual(-1, onItsDay)
+        Assert.Equal(-1, tranOnWeekBefore)
     End Sub
 
     ' REPORT > Report Wizard, a layout report (.repx): the tables (queries) of the layout picked are listed

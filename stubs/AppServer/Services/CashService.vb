@@ -74,14 +74,14 @@ Namespace Services
             Next
             FilteredBetween(result, "MaturityDate", LazBizDate.AddDays(1), BizDate2, "qCurrencyCode", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc)
             ' The placements Cash Deal Entry saved (its cash events FP and RP, not reversed) that mature in the same window too,
-            ' each its own holding, not settled, with its institution's issuer group, its fund's cash buffer setting and its
-            ' interest to maturity.
+            ' each its own holding, settled once its maturity is (SettFlag, as UpdateSettlementTrnbyTrnID marks it), with its
+            ' institution's issuer group, its fund's cash buffer setting and its interest to maturity.
             For Each deal As DataRow In Table("BoCshEventTrn").Select()
                 If Not {"FP", "RP"}.Contains(Text(deal("qTrnCode"))) OrElse Reversed(deal) OrElse Not InRange(deal, "MaturityDate", LazBizDate.AddDays(1), BizDate2) OrElse
                    Not Matches(deal, {"SettCurrency", If(Currency = "", Nothing, Currency), "qFundCode", FundCode, "qCPCode", SecDesc}) Then Continue For
                 Dim values As Object() = {"qEventTrxID", deal("qEventTrxID"), "qMasterID", deal("qEventTrxID"), "qFundCode", deal("qFundCode"), "qCurrencyCode", deal("SettCurrency"), "qCPCode", deal("qCPCode"),
                     "qBankAccNo", deal("qBankAccNo"), "qStockCode", deal("qStockCode"), "qIssuerGrpCode", Desc("qIssuerGrpCode", "aaAAAIssuerSdf", "qIssuerCode", Desc("qIssuerCode", "aaCshCounterPartyPdf", "qCPCode", deal("qCPCode"))),
-                    "TradeDate", deal("TradeDate"), "MaturityDate", deal("MaturityDate"), "UnitFaceValue", deal("UnitFaceValue"), "TranIncome", RadarCashService.DealInterest(deal), "TranYTM", deal("TranYTM"), "SettFlag", 0,
+                    "TradeDate", deal("TradeDate"), "MaturityDate", deal("MaturityDate"), "UnitFaceValue", deal("UnitFaceValue"), "TranIncome", RadarCashService.DealInterest(deal), "TranYTM", deal("TranYTM"), "SettFlag", Num(Desc("SettFlag", "BoCshEventTrn", "qEventTrxID", deal("qEventTrxID"))),
                     "CshTrnAccruedValuation", deal("CshTrnAccruedValuation"), "BufferAbsolute", Num(Desc("BufferAbsolute", "FoCshBufferSettingSdf", "qFundCode", deal("qFundCode"))),
                     "BufferPercentage", Num(Desc("BufferPercentage", "FoCshBufferSettingSdf", "qFundCode", deal("qFundCode")))}
                 Dim placement As DataRow = result.NewRow()

@@ -498,7 +498,7 @@ Namespace Services
         End Function
 
         Public Function GetTranByTradeDate(ByVal DateValue As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ProductType As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranByTradeDate
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qProductType", KeyOrAll(ProductType))
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "TradeDate", DateValue.Date, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qProductType", KeyOrAll(ProductType))
         End Function
 
         Public Function GetTranSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetTranSettMasterDetails
@@ -865,7 +865,8 @@ Namespace Services
 
         Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
             ' Each record is "event id,amount,0,bank account,CSH": the maturing placement of that event is
-            ' settled, so the maturity listings show it settled (SettFlag 1). False when no record names
+            ' settled, so the maturity listings show it settled (SettFlag 1), a placement Cash Deal Entry
+            ' saved (its cash event, which Load Maturity offers) as a stored one. False when no record names
             ' a placement still to settle.
             Dim settled As Boolean = False
             For Each record As String In If(arrHdr, New String() {}).Where(Function(r) Not String.IsNullOrEmpty(r))
@@ -881,6 +882,10 @@ Namespace Services
                         store.AcceptChanges()
                     End SyncLock
                 Next
+                If Find("qEventTrxID", "BoCshEventTrn", "qEventTrxID", sEventID) IsNot Nothing AndAlso Desc("SettFlag", "BoCshEventTrn", "qEventTrxID", sEventID) <> "1" Then
+                    Upsert("BoCshEventTrn", 1, "qEventTrxID", sEventID, "SettFlag", 1)
+                    settled = True
+                End If
             Next
             Return settled
         End Function
