@@ -534,9 +534,10 @@ Public Class ScreensOfPiece4Tests
     <Fact>
     Public Sub EquityStockViewSumsTheFundsHoldingsAndOpenOrdersOfAStock()
         SignIn()
-        ' FUND01 lends 5,000 of its 1155 (an SBL position of its own).
+        ' FUND01 lent 8,000 of its 1155 (an SBL position of its own) and has 3,000 of them returned.
         Dim lent As String = "SBL" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", lent, "qFundCode", "FUND01", "qStockCode", "1155", "qProductType", "SBL", "UnitFaceValue", -5000, "HistoryDate", New Date(2026, 12, 1))
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", lent, "qFundCode", "FUND01", "qStockCode", "1155", "qProductType", "SBL", "UnitFaceValue", -8000, "HistoryDate", New Date(2026, 12, 1))
+        AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", lent, "qMasterID", lent, "qProductType", "SBL", "qTrnCode", "ZM", "UnitFaceValue", -3000)
         Dim screen As New UcRPStockView
         screen.Set_ProductType("EQT")
         Try
@@ -555,7 +556,7 @@ Public Class ScreensOfPiece4Tests
                                                      Assert.Equal(3.8, CDbl(grid.GetRowCellValue(holding, "UnGnLP")))
                                                      Dim sale As Integer = FindRow(grid, "UnitFaceValue", -15000.0)
                                                      Assert.Equal(-0.12, CDbl(grid.GetRowCellValue(sale, "MVP")))
-                                                     ' 1155: FUND01's two positions (10,000 each, 188,000 in all), 5,000 of them lent.
+                                                     ' 1155: FUND01's two positions (10,000 each, 188,000 in all), 5,000 of them still lent.
                                                      Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode").SetMyValue("1155")
                                                      grid = View(screen, "GridFund")
                                                      holding = settled("FUND01")
@@ -573,6 +574,7 @@ Public Class ScreensOfPiece4Tests
                                                  End Sub)
         Finally
             AppServer.Store.Delete("BoAAAPositionMstHst", "qMasterID", lent)
+            AppServer.Store.Delete("BoAAAPositionTrn", "qEventTrxID", lent)
         End Try
         Assert.Empty(Messages)
     End Sub

@@ -594,7 +594,8 @@ Public Class ScreensOfPiece7Tests
     ' SBL > Recall | Return Transaction: the security look-up lists the securities approved for lending;
     ' one picked lists its lent parcels with their lending agency and the units left; a recall unit
     ' that differs from the quantities keyed in the grid is refused; matching ones, confirmed, are sent
-    ' and the screen starts again; picked again, each parcel shows the units its recall left.
+    ' and the screen starts again; picked again, each parcel shows the units its recall left, and a parcel
+    ' whose units left are returned is no longer listed.
     <Fact>
     Public Sub RecallListsTheParcelsOfASecurityAndChecksTheTotal()
         SignIn()
@@ -607,7 +608,7 @@ Public Class ScreensOfPiece7Tests
         AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", stock & "-4", "qFundCode", "FUND03", "qStockCode", stock, "qProductType", "SBL", "UnitFaceValue", "-2000")
         Dim _uc As New ObreRo.UcRSBLRecallTransaction
         Dim parcels As List(Of String) = Nothing, units As List(Of String) = Nothing, refused As String() = Nothing, cleared As Boolean = False
-        Dim securities As List(Of String) = Nothing, agencies As List(Of String) = Nothing, unitsLeft As List(Of String) = Nothing
+        Dim securities As List(Of String) = Nothing, agencies As List(Of String) = Nothing, unitsLeft As List(Of String) = Nothing, parcelsLeft As List(Of String) = Nothing
         OpenTab(_uc, "Recall | Return Transaction", Sub()
                                                         Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridTran")
                                                         Dim sec = Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "CmbSecCode")
@@ -631,6 +632,14 @@ Public Class ScreensOfPiece7Tests
                                                         PickFromList(_uc, "CmbSecCode", stock, DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
                                                         GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sec, {EventArgs.Empty})
                                                         unitsLeft = ListedIn(grid, "UnitFaceValue")
+                                                        CType(grid.DataSource, DataTable).Rows(1)("RecallQty") = 4000
+                                                        Find(Of DevExpress.XtraEditors.TextEdit)(_uc, "TxtRecallUnit").Text = "4000"
+                                                        Find(Of DevExpress.XtraEditors.ComboBoxEdit)(_uc, "CmbRecallReturn").SelectedIndex = 1
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(_uc, "BtnSave")
+                                                        PickFromList(_uc, "CmbSecCode", stock, DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph)
+                                                        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sec, {EventArgs.Empty})
+                                                        parcelsLeft = ListedIn(grid, "ParcelID")
                                                     End Sub)
         Assert.Equal({stock & "P1", stock & "P2"}, parcels)
         Assert.Equal({10000.0, 5000.0}, units.Select(Function(u) CDbl(u)).ToArray())
@@ -641,5 +650,6 @@ Public Class ScreensOfPiece7Tests
         Assert.Contains(FendarenMultilingual.Class_EN_US.Str_SaveSuccessfully, Messages)
         Assert.True(cleared)
         Assert.Equal({7000.0, 4000.0}, unitsLeft.Select(Function(u) CDbl(u)).ToArray())
+        Assert.Equal({stock & "P1"}, parcelsLeft)
     End Sub
 End Class

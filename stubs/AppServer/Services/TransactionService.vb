@@ -324,10 +324,11 @@ Namespace Services
         End Function
 
         Public Function GetMstSBLByStock(ByVal SecCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements ITransactionService.GetMstSBLByStock
-            ' The stock's SBL parcels: its positions of the SBL product that carry a parcel and a master ID.
+            ' The stock's SBL parcels still out: its positions of the SBL product that carry a parcel and a master ID, less
+            ' those recalled or returned in full. Each keeps the parcel's units; the screen takes off those matured itself.
             Dim result As DsProGenBo.BoAAAPositionMstHstDataTable = ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qStockCode", KeyOrAll(SecCode), "qProductType", "SBL")
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
-                If String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) OrElse String.IsNullOrEmpty(If(Text(row("qMasterID")), "").Trim()) Then row.Delete()
+                If String.IsNullOrEmpty(If(Text(row("ParcelID")), "").Trim()) OrElse String.IsNullOrEmpty(If(Text(row("qMasterID")), "").Trim()) OrElse SBLUnitsOut(row) = 0 Then row.Delete()
             Next
             result.AcceptChanges()
             Return result
@@ -382,8 +383,16 @@ Namespace Services
         End Function
 
         Public Function GetTotalSBLUnitByFundByStock(ByVal FundCode As String, ByVal StockCode As String) As Decimal Implements ITransactionService.GetTotalSBLUnitByFundByStock
-            ' The fund's SBL positions in the stock now (each on the latest date it is held), their units as stored (lent negative).
-            Return CDec(LatestHoldings("qFundCode", If(FundCode, ""), "qStockCode", If(StockCode, ""), "qProductType", "SBL").Sum(Function(r) Num(r("UnitFaceValue"))))
+            ' The fund's SBL positions in the stock now (each on the latest date it is held), their units still out (lent negative).
+            Return LatestHoldings("qFundCode", If(FundCode, ""), "qStockCode", If(StockCode, ""), "qProductType", "SBL").Sum(Function(r) SBLUnitsOut(r))
+        End Function
+
+        ''' <summary>The units of an SBL position still out: its units less those recalled or returned (its maturities, as
+        ''' GetSBLTotalMaturedUnitByMasterID sums them), none once all are.</summary>
+        Private Function SBLUnitsOut(ByVal position As DataRow) As Decimal
+            Dim units As Decimal = CDec(Num(position("UnitFaceValue")))
+            Dim matured As Decimal = If(Text(position("qMasterID")) = "", 0D, GetSBLTotalMaturedUnitByMasterID(Text(position("qMasterID"))))
+            Return If(Math.Abs(units) <= matured, 0D, units - Math.Sign(units) * matured)
         End Function
 
         Public Function GetTradingLostByID(ByVal TrdLossID As String) As DsProRskMo.FoAAATradingLostTrnDataTable Implements ITransactionService.GetTradingLostByID
