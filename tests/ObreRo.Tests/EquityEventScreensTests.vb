@@ -98,7 +98,15 @@ Public Class EquityEventScreensTests
         Dim _uc As New ObreRo.UcRPCorpEvtSplit
         Dim noCode As String() = Nothing, dividends As String() = Nothing, otherDay As String() = Nothing
         Dim unsplit As String() = Nothing, entered As String() = Nothing, readBack As String() = Nothing
-        Dim method As String = Nothing, remarks As String = Nothing, bonus As String() = Nothing
+        Dim method As String = Nothing, remarks As String = Nothing, bonus As String() = Nothing, generated As String() = Nothing
+        ' The bonus issue EVD0002 (5347, 1 for 10, ex-date 8 December 2026) generated as the user does.
+        Dim generate As New ObreRo.UcRPExeCorpEvt
+        OpenTab(generate, "Generate Corp. Event", Sub()
+                                                      Find(Of DevExpress.XtraEditors.DateEdit)(generate, "dtExDate").DateTime = New Date(2026, 12, 8)
+                                                      Press(generate, "btnCorpRefresh")
+                                                      ViewOf(generate, "GridControlExeCorpEvt").SetRowCellValue(ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(generate, "GridControlExeCorpEvt"), "DECLAREID").IndexOf("EVD0002"), "Select", True)
+                                                      Press(generate, "btnGenerate")
+                                                  End Sub)
         OpenTab(_uc, "Corporate Event Split", Sub()
                                                   Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcOriTran")
                                                   Dim splitGrid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcSplitTran")
@@ -147,8 +155,18 @@ Public Class EquityEventScreensTests
                                                   SplitOff(splitGrid, 400D, "UFV")
                                                   bonus = bonus.Concat(lines()).ToArray()
                                                   Press(_uc, "btnSave")
+                                                  ' The bonus generated stands as the units it booked (FUND02's 1,950 for its 19,500) and splits so too.
+                                                  Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dtpTranDate").DateTime = New Date(2026, 12, 8)
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbTrnCode").SetMyValue("SB")
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND02")
+                                                  Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbStockCode").SetMyValue("5347")
+                                                  Tick(grid, 0, "Select")
+                                                  generated = lines()
+                                                  SplitOff(splitGrid, 450D, "UFV")
+                                                  generated = generated.Concat(lines()).ToArray()
+                                                  Press(_uc, "btnSave")
                                               End Sub)
-        Assert.Equal({"No Changes Detected!", "Record Saved!", "Record Saved!"}, Messages)
+        Assert.Equal({"No Changes Detected!", "Record Saved!", "Record Saved!", "Record Saved!"}, Messages)
         Assert.Empty(noCode)
         Assert.Empty(otherDay)
         Assert.Equal({"CES6D01", "CES6D02"}, dividends)
@@ -159,6 +177,7 @@ Public Class EquityEventScreensTests
         Assert.Equal(split, readBack)
         Assert.Equal("Split to two payees", remarks)
         Assert.Equal({"_Balance 0.00 1000.00 0.00", "_Balance 0.00 600.00 0.00", "New 0.00 400.00 0.00"}, bonus)
+        Assert.Equal({"_Balance 0.00 1950.00 0.00", "_Balance 0.00 1500.00 0.00", "New 0.00 450.00 0.00"}, generated)
     End Sub
 
     ''' <summary>Adds a split line with the Insert key and enters its net proceeds (or the field named) in the grid.</summary>

@@ -70,7 +70,10 @@ Namespace Services
             ' before the ex-date (holding basis 0) or on it, from the holdings' history. The dividend is
             ' worked as the income adjustment works it: taxable holding x DivRate %, tax exempt holding
             ' x TEDivRate %, tax and other charges the taxable and gross times their rates as entered;
-            ' a bonus or rights ratio gives holding x Ratio units. The answer is each event's
+            ' a bonus or rights ratio gives holding x Ratio units. Its split line (the _Ori row Corporate
+            ' Event Split reads) holds what it booked: the units entitled and the amounts, in the foreign
+            ' currency too at the rate 1 it is booked at, at no cost, with no counterparty or contract note
+            ' yet (the split's payees and Edit enter them). The answer is each event's
             ' transaction numbers. All funds are of cycle 0 here, so cycle 0 books them all.
             Dim lines As New List(Of String)
             Dim currencies As String() = If(Curr, "").Split(","c)
@@ -99,7 +102,9 @@ Namespace Services
                         Insert("BoAAAPositionTrn", common.Concat({"qEvtDeclareID", decl("qEvtDeclareID"), "qMasterID", last("qMasterID"), "PayDate", payDate, "ExchgRateSF", 1, "TranIncome", taxable + exempt, "TranExpenses", tax + others, "Remarks", field("Remarks")}).ToArray())
                         Insert("v_BoAAAPositionTrn", common.Concat({"StockName", Find("StockName", "aaAAASecuritySdf", "qStockCode", stock), "qTranMethod", "N"}).ToArray())
                         Insert("spGetCorpEvtSplitData", "EventID", trxID, "SplitType", "_Ori", "qFundCode", last("qFundCode"), "qStockCode", stock, "StockName", Find("StockName", "aaAAASecuritySdf", "qStockCode", stock), "qTrnCode", decl("qTrnCode"), "TradeDate", evtExDate, "AccDate", evtExDate, "PayDate", payDate, "ExchgRateSF", 1,
-                               "UFV", units, "SCGrossProceed", taxable + exempt, "SCNetProceed", taxable + exempt - tax - others, "SCTaxDiv", taxable, "SCTEDiv", exempt, "SCTaxAmt", tax, "SCOthCharges", others, "SCIncPur", 0, "Remarks", field("Remarks"))
+                               "qCPCode", "", "ContractNote", "", "UFV", entitled, "SCGrossProceed", taxable + exempt, "SCNetProceed", taxable + exempt - tax - others,
+                               "SCTaxDiv", taxable, "SCTEDiv", exempt, "SCTaxAmt", tax, "SCOthCharges", others, "SCIncPur", 0, "FCTaxDiv", taxable, "FCTEDiv", exempt, "FCTaxAmt", tax, "FCOthCharges", others, "FCIncPur", 0,
+                               "CostSC", 0, "CostFC", 0, "Remarks", field("Remarks"))
                         booked.Add(trxID)
                     Next
                 End If
