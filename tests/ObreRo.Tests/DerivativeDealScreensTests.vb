@@ -194,18 +194,49 @@ Public Class DerivativeDealScreensTests
     ' PORTFOLIO > Linked Note Deal Entry (created with Set_Flag(False), the back-office form): the
     ' back-office dates and Reverse are shown and the treasury dealer is not; without a counterparty
     ' nothing is booked and the entries stay; with one the deal is booked, with its holding, and the
-    ' screen starts again. Reverse lists the linked notes of its trade date (2 January 2026, not the
-    ' sample equity purchase TRX00000301 of that day); the deal ticked and reversed leaves the listing
-    ' and its holding goes.
+    ' screen starts again. Transaction Type Maturity offers the note held once; matured on 2 January 2026
+    ' it is offered no more and its holding goes. Reverse lists the linked notes of its trade date (2
+    ' January 2026, not the sample equity purchase TRX00000301 of that day): the deal and its maturity;
+    ' the maturity reversed puts the holding back. DERIVATIVE > Linked Note Allocation's Maturity (the
+    ' front-office form) offers and matures it too. The deal ticked and reversed leaves the listing.
     <Fact>
     Public Sub LinkedNoteBackOfficeBooksTheDealOnceItsCounterpartyIsGiven()
         SignIn()
         Dim uc As New ObreRo.UCRDLNKDealEntry
         uc.Set_Flag(False)
         Dim reverseShown As Boolean = False, dealerShown As Boolean = True
-        Dim messagesWithoutCP As Integer = -1, principalKept As Decimal = 0, cpAfter As Object = "unset"
-        Dim held As Integer = 0, listed As List(Of String) = Nothing, listedAfter As List(Of String) = Nothing
+        Dim messagesWithoutCP As Integer = -1, principalKept As Decimal = 0, cpAfter As Object = "unset", booked As String = Nothing
+        Dim held As New List(Of Integer), listed As New List(Of List(Of String)), offered As New List(Of List(Of String))
         Dim holding = Function() AppServer.Store.Table("sp_GetDevMstFundView").Select("qFundCode = 'DDSF2' AND qProductType = 'LNK'").Length
+        Dim mature = Sub(screen As ObreRo.UCRDLNKDealEntry)
+                         WhenShown(Of ObreRo.FormLNKMaturity)(Sub(f)
+                                                                  Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtpMatAccDate").DateTime = New Date(2026, 1, 2)
+                                                                  offered.Add(ShownIn(ViewOf(f, "gcList"), "qFundCode"))
+                                                                  ViewOf(f, "gcList").SetRowCellValue(offered.Last().IndexOf("DDSF2"), "Select", True)
+                                                                  Answers.Enqueue(DialogResult.Yes)
+                                                                  Press(f, "btnSave")
+                                                                  Press(f, "btnSearch")
+                                                                  offered.Add(ShownIn(ViewOf(f, "gcList"), "qFundCode"))
+                                                              End Sub)
+                         Find(Of DevExpress.XtraEditors.RadioGroup)(screen, "rdgTranType").SelectedIndex = 1
+                         held.Add(holding())
+                     End Sub
+        Dim reverse = Sub(screen As ObreRo.UCRDLNKDealEntry, trnCode As String)
+                          WhenShown(Of ObreRo.FormLNKListing)(Sub(f)
+                                                                  Dim search = Sub()
+                                                                                   Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtpTradeDate").DateTime = New Date(2026, 1, 2)
+                                                                                   Press(f, "btnSearch")
+                                                                                   Dim view = ViewOf(f, "gcTrnList")
+                                                                                   listed.Add(ShownIn(view, "qFundCode").Zip(ShownIn(view, "qTrnCode"), Function(fund, code) fund & " " & code).ToList())
+                                                                               End Sub
+                                                                  search()
+                                                                  ViewOf(f, "gcTrnList").SetRowCellValue(listed.Last().IndexOf("DDSF2 " & trnCode), "Select", True)
+                                                                  Press(f, "btnReverse")
+                                                                  search()
+                                                              End Sub)
+                          Press(screen, "btnReverse")
+                          held.Add(holding())
+                      End Sub
         OpenTab(uc, "Linked Note Deal Entry", Sub()
                                                   reverseShown = Find(Of Control)(uc, "btnReverse").Visible
                                                   dealerShown = Find(Of Control)(uc, "txtTreasuryDealer").Visible
@@ -218,30 +249,34 @@ Public Class DerivativeDealScreensTests
                                                   principalKept = Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcPrincipalAmt").Value
                                                   Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCP").EditValue = "BRK01"
                                                   Press(uc, "btnSave")
+                                                  booked = Messages(0)
                                                   cpAfter = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCP").EditValue
-                                                  held = holding()
-                                                  WhenShown(Of ObreRo.FormLNKListing)(Sub(f)
-                                                                                          Find(Of DevExpress.XtraEditors.DateEdit)(f, "dtpTradeDate").DateTime = New Date(2026, 1, 2)
-                                                                                          Press(f, "btnSearch")
-                                                                                          Dim view = ViewOf(f, "gcTrnList")
-                                                                                          listed = ShownIn(view, "qFundCode").Zip(ShownIn(view, "qStockCode"), Function(fund, stock) fund & " " & stock).ToList()
-                                                                                          view.SetRowCellValue(listed.IndexOf("DDSF2 DLN*MYR*B01"), "Select", True)
-                                                                                          Press(f, "btnReverse")
-                                                                                          Press(f, "btnSearch")
-                                                                                          listedAfter = ShownIn(ViewOf(f, "gcTrnList"), "qFundCode")
-                                                                                      End Sub)
-                                                  Press(uc, "btnReverse")
+                                                  held.Add(holding())
+                                                  mature(uc)
+                                                  reverse(uc, "LM")
                                               End Sub)
+        Dim allocation As New ObreRo.UCRDLNKDealEntry
+        OpenTab(allocation, "Linked Note Allocation", Sub() mature(allocation))
+        Dim allocationMessages As String() = Messages.ToArray()
+        Dim again As New ObreRo.UCRDLNKDealEntry
+        again.Set_Flag(False)
+        OpenTab(again, "Linked Note Deal Entry", Sub() reverse(again, "LP"))
         Assert.True(reverseShown)
         Assert.False(dealerShown)
         Assert.Equal(0, messagesWithoutCP)
         Assert.Equal(150000D, principalKept)
-        Assert.Equal("1 linked note deal(s) booked.", Messages(0))
+        Assert.Equal("1 linked note deal(s) booked.", booked)
         Assert.Equal("", CStr(cpAfter))
-        Assert.Equal(1, held)
-        Assert.Equal({"DDSF2 DLN*MYR*B01"}, listed.ToArray())
-        Assert.DoesNotContain("DDSF2", listedAfter)
-        Assert.Equal(0, holding())
+        Assert.Equal({1, 0, 1, 0, 0}, held.ToArray())
+        Assert.Equal({"Done!"}, allocationMessages)
+        Assert.Single(offered(0).Where(Function(fund) fund = "DDSF2"))
+        Assert.DoesNotContain("DDSF2", offered(1))
+        Assert.Contains("DDSF2", offered(2))
+        Assert.DoesNotContain("DDSF2", offered(3))
+        Assert.Equal({"DDSF2 LP", "DDSF2 LM"}, listed(0).ToArray())
+        Assert.Equal({"DDSF2 LP"}, listed(1).ToArray())
+        Assert.Equal({"DDSF2 LP"}, listed(2).ToArray())
+        Assert.DoesNotContain("DDSF2 LP", listed(3))
     End Sub
 
     ' PORTFOLIO > Derivative Structure Product Screen: the product picked gives its currency and type;

@@ -251,22 +251,17 @@ Namespace Services
         Public Sub LNKEvent(ByVal DTLNK As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal StartSettleDate As Date, ByVal ExpiryDate As Date, ByVal CP As String, ByVal p9 As String, ByVal CurrencyPair As String, ByVal YTBank As Decimal, ByVal Remarks As String, ByVal p13 As Boolean, ByVal False2 As Boolean, ByVal StrikePrice As Decimal, ByVal SpotPrice As Decimal, ByVal PlaceAccDate As Date, ByVal MatAccDate As Date, ByVal ExpiryRate As Decimal, ByVal p20 As Decimal, ByVal p21 As String, ByVal ExcelBasis As Integer, ByVal ValCode As String, ByVal DerType As String, ByVal LNPrice As Decimal, ByRef Msg As String, ByVal FXConv As Boolean) Implements IProcessingService.LNKEvent
             ' Each fund line of the linked note / DCI is booked as a deal of its own (a line loaded again from the listing,
             ' its qLnkTrnID, replaces its deal), which the deal listing reads back as the deal entry loads it, and as the
-            ' fund's holding of the note in the derivative fund view (the deal's ID its master), valued at its cost as the
-            ' view's pending notes are: its principal, the amount invested (SettleAmount) at the line's rate.
-            Dim master = Function(c As String) SecurityField(StockCode, c, "aaDerSecurityPdf", "qStockCode")
+            ' fund's holding of the note in the derivative fund view (RadarDerivativeService.LNKHolding).
             Dim booked As Integer = 0
             For Each row As DataRow In DTLNK.Rows
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
                 Dim sEventID As String = If(Text(row("qLnkTrnID")) <> "", Text(row("qLnkTrnID")), NextNo("LNK"))
                 Dim face As Double = Num(row("PrincipalAmt")), invested As Double = Num(row("SettleAmount")), rate As Double = If(Num(row("ExchgRateSF")) > 0, Num(row("ExchgRateSF")), 1)
                 Upsert("pvBoAAAPositionTrnGetTrnMstExt", 1, "qEventTrxID", sEventID, "MasterBuyID", sEventID, "ParcelID", ParcelID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "qDerType", DerType,
-                       "qCPCode", CP, "SettCurrency", p9, "UnderlyingAsset", p21, "fPriceMultiple", p20, "TradeDate", TradeDate, "AccDate", PlaceAccDate, "PayDate", StartSettleDate, "MaturityDate", MaturityDate, "NCD", ExpiryDate,
+                       "qCPCode", CP, "SettCurrency", p9, "qCurrencyPair", CurrencyPair, "UnderlyingAsset", p21, "fPriceMultiple", p20, "TradeDate", TradeDate, "AccDate", PlaceAccDate, "PayDate", StartSettleDate, "MaturityDate", MaturityDate, "NCD", ExpiryDate,
                        "SecondPrincipal", face, "CostSC", invested, "UnitFaceValue", row("AltCurUFV"), "TranYTM", row("Yield"), "WSYTM", YTBank, "WSProfit", row("WSProfit"), "ExchgRateSF", rate, "UPFrCharRate", row("HandlingRate"),
                        "UPFrCharAmt", row("HandlingFee"), "CapValue", row("IntReceived"), "fTranRefPrice", StrikePrice, "WSPrice", SpotPrice, "TranPrice", LNPrice, "DayCountBasis", ExcelBasis, "ValCode", ValCode, "Remarks", Remarks, "ReversalFlag", 0)
-                Upsert("sp_GetDevMstFundView", 1, "qMasterID", sEventID, "qFundCode", row("qFundCode"), "qProductType", "LNK", "qStockCode", StockCode, "qDerType", DerType, "StockName", master("StockName"),
-                       "StockCurrency", master("StockCurrency"), "qAssetClass", master("qAssetClass"), "qKLSESector", master("qKLSESector"), "SectorName", Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", master("qKLSESector")),
-                       "PurchaseDate", TradeDate, "MaturityDate", MaturityDate, "UnitFaceValue", face, "RefPrice", StrikePrice, "CostSC", invested, "CostFC", invested / rate, "MarketValueFC", invested / rate,
-                       "AvgCost", If(face = 0, 0, invested / rate / face), "AvgCostSC", If(face = 0, 0, invested / face), "AccruedInterest", 0, "Price", 0, "PurchaseYTM", 0, "ValueYTM", 0, "UnGnL", 0, "FreezeUnit", 0, "TTrade", 0)
+                RadarDerivativeService.LNKHolding(sEventID)
                 booked += 1
             Next
             Msg = booked & " linked note deal(s) booked."

@@ -9,13 +9,14 @@ Namespace Services
         ''' The stored holding rows of the view that are of the group's funds, and the group's linked notes
         ''' (FoLnkPositionTrn, not cancelled) as pending rows (TTrade 1) valued from their deal as the view's
         ''' other pending rows are, at cost: at their principal (else the principal ordered), settlement amount
-        ''' (else the principal) at their rate, maturity and strike price, with no gain or loss.
+        ''' (else the principal) at their rate, maturity and strike price, with no gain or loss. A maturity
+        ''' order (LM) is none: it is booked as it is saved (SaveLNKFoTrn), taking its holding off the view.
         ''' </summary>
         Public Function GetDEVMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProDevFo.sp_GetDevMstFundViewDataTable Implements IRadarDerivativeService.GetDEVMstFundView
             Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
             Dim result As DsProDevFo.sp_GetDevMstFundViewDataTable = GroupRows(New DsProDevFo.sp_GetDevMstFundViewDataTable, FundGrpCode)
             Dim notes As New DsProDevFo.FoDevMstFundViewDataTable
-            For Each order As DataRow In Table("FoLnkPositionTrn").Select().Where(Function(r) OfFunds(r, funds))
+            For Each order As DataRow In Table("FoLnkPositionTrn").Select().Where(Function(r) OfFunds(r, funds) AndAlso Not Same(Stored(r, "qTrnCode"), "LM"))
                 Dim principal As Double = If(Num(Stored(order, "PrincipalAmt")) <> 0, Num(Stored(order, "PrincipalAmt")), Num(Stored(order, "OrderPrincipalAmt")))
                 AddOrderRow(notes, "LNK", order, principal, If(Num(Stored(order, "SettleAmount")) <> 0, Num(Stored(order, "SettleAmount")), principal), Stored(order, "MaturityDate"), Num(Stored(order, "StrikePrice")))
             Next
@@ -58,6 +59,22 @@ Namespace Services
             result.AcceptChanges()
             Return result
         End Function
+
+        ''' <summary>
+        ''' The fund's holding of a linked note / DCI deal booked (ProcessingService.LNKEvent) in the view, the deal's ID
+        ''' its master, valued at its cost as the view's pending notes are: its principal, the amount invested at the
+        ''' deal's rate, its maturity and strike price, with no gain or loss.
+        ''' </summary>
+        Friend Shared Sub LNKHolding(ByVal eventID As String)
+            Dim deal As DataRow = StoreRows("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", eventID).Select().First()
+            Dim stock As String = Text(deal("qStockCode"))
+            Dim master = Function(c As String) SecurityField(stock, c, "aaDerSecurityPdf", "qStockCode")
+            Dim face As Double = Num(deal("SecondPrincipal")), invested As Double = Num(deal("CostSC")), rate As Double = Num(deal("ExchgRateSF"))
+            Upsert("sp_GetDevMstFundView", 1, "qMasterID", eventID, "qFundCode", deal("qFundCode"), "qProductType", "LNK", "qStockCode", stock, "qDerType", deal("qDerType"), "StockName", master("StockName"),
+                   "StockCurrency", master("StockCurrency"), "qAssetClass", master("qAssetClass"), "qKLSESector", master("qKLSESector"), "SectorName", Desc("SectorName", "aaAAASectorKLSESdf", "qKLSESector", master("qKLSESector")),
+                   "PurchaseDate", deal("TradeDate"), "MaturityDate", deal("MaturityDate"), "UnitFaceValue", face, "RefPrice", deal("fTranRefPrice"), "CostSC", invested, "CostFC", invested / rate, "MarketValueFC", invested / rate,
+                   "AvgCost", If(face = 0, 0, invested / rate / face), "AvgCostSC", If(face = 0, 0, invested / face), "AccruedInterest", 0, "Price", 0, "PurchaseYTM", 0, "ValueYTM", 0, "UnGnL", 0, "FreezeUnit", 0, "TTrade", 0)
+        End Sub
 
         ''' <summary>
         ''' Adds the order to the fund view's orders at the amounts given, with its trade date, rate (1 where

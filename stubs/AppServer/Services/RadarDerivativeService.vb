@@ -106,8 +106,36 @@ Namespace Services
         End Sub
 
         Public Function GenLNKMaturity(ByVal dt2 As DataTable, ByVal MatAccDate As Date, ByVal MatSettDate As Date) As Boolean Implements IRadarDerivativeService.GenLNKMaturity
-            Save(dt2)
+            ' Each holding ticked (its master the deal's ID) matures on the accounting date (LNKMaturity); True when one
+            ' matured (none does when none was ticked).
+            Dim matured As Integer = 0
+            For Each sent As DataRow In dt2.Rows
+                If LNKMaturity(Text(sent("qMasterID")), MatAccDate, MatSettDate, sent("ExpiryRate"), sent("ConvertUnderlying")) Then matured += 1
+            Next
+            Return matured > 0
+        End Function
+
+        ''' <summary>
+        ''' Books the maturity of the linked note / DCI deal (ProcessingService.LNKEvent) whose ID is the master given, held
+        ''' and not yet matured: a deal of its own (LM) on the deal's terms and amounts, traded and accounted on the date
+        ''' given, naming the deal it matures (MasterBuyID), which the deal listing offers to reverse; the holding leaves
+        ''' the fund view. False where no such deal is held.
+        ''' </summary>
+        Private Shared Function LNKMaturity(ByVal masterID As String, ByVal accDate As Date, ByVal settleDate As Date, ByVal expiryRate As Object, ByVal convert As Object) As Boolean
+            Dim deal As DataRow = StoreRows("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", If(masterID, ""), "qTrnCode", "LP").Select().FirstOrDefault()
+            If deal Is Nothing OrElse Reversed(deal) OrElse LNKMatured(masterID) Then Return False
+            Dim values As New List(Of Object) From {"qEventTrxID", NextNo("LNK"), "MasterBuyID", masterID, "qTrnCode", "LM", "TradeDate", accDate, "AccDate", accDate, "PayDate", settleDate, "ExpiryRate", expiryRate, "ConvertUnderlying", convert}
+            For Each column As DataColumn In deal.Table.Columns
+                If Not values.Contains(column.ColumnName) Then values.AddRange({column.ColumnName, deal(column)})
+            Next
+            Upsert("pvBoAAAPositionTrnGetTrnMstExt", 1, values.ToArray())
+            Delete("sp_GetDevMstFundView", "qMasterID", masterID)
             Return True
+        End Function
+
+        ''' <summary>True when the linked note / DCI deal has a maturity (LM) booked that is not reversed.</summary>
+        Private Shared Function LNKMatured(ByVal masterID As String) As Boolean
+            Return StoreRows("pvBoAAAPositionTrnGetTrnMstExt", "MasterBuyID", masterID, "qTrnCode", "LM").Select().Any(Function(r) Not Reversed(r))
         End Function
 
         Public Function GetaAnalyticDataByAnalyticIDNType(ByVal AnalyticID As String, ByVal arg1 As String) As dsProRskPa.aaAAAAnalyticDataSdfDataTable Implements IRadarDerivativeService.GetaAnalyticDataByAnalyticIDNType
@@ -245,7 +273,26 @@ Namespace Services
         End Function
 
         Public Function GetLNKHoldingForMaturity(ByVal arg0 As String, ByVal FundCode As String, ByVal Cycle As String, ByVal arg3 As String, ByVal DerType As String) As DsProGenBo.pvBoAAAPositionMstHstGetDCIHoldingForMaturityDataTable Implements IRadarDerivativeService.GetLNKHoldingForMaturity
-            Return Filtered(New DsProGenBo.pvBoAAAPositionMstHstGetDCIHoldingForMaturityDataTable, "qFundCode", FundCode, "qCycle", Cycle)
+            ' The linked notes / DCIs of the fund ("%%": every fund) and type asked that are held and not yet matured, as they
+            ' stand whichever the cycle: each deal booked (ProcessingService.LNKEvent) not reversed and with no maturity
+            ' (LNKMaturity) not reversed, as its holding (the deal's ID its master) on the deal's terms, the interest it
+            ' receives its maturity profit.
+            Dim result As New DsProGenBo.pvBoAAAPositionMstHstGetDCIHoldingForMaturityDataTable
+            For Each deal As DataRow In StoreRows("pvBoAAAPositionTrnGetTrnMstExt", "qFundCode", KeyOrAll(FundCode), "qDerType", AllOr(DerType), "qTrnCode", "LP").Rows
+                If Reversed(deal) OrElse LNKMatured(Text(deal("qEventTrxID"))) Then Continue For
+                Dim currency As String = If(Text(deal("SettCurrency")), ""), pair As String = If(Text(deal("qCurrencyPair")), "")
+                Dim values As Object() = {"qMasterID", deal("qEventTrxID"), "ParcelID", deal("ParcelID"), "qFundCode", deal("qFundCode"), "qStockCode", deal("qStockCode"), "qDerType", deal("qDerType"), "qCPCode", deal("qCPCode"),
+                    "UnderlyingAsset", deal("UnderlyingAsset"), "StockCurrency", SecurityField(Text(deal("qStockCode")), "StockCurrency", "aaDerSecurityPdf", "qStockCode"), "qCurrencyCode", currency, "qFloatCurrency", If(currency = "", "", pair.Replace(currency, "")),
+                    "qCurrencyPair", pair, "SecondPrincipal", Num(deal("SecondPrincipal")), "CostSC", Num(deal("CostSC")), "UnitFaceValue", Num(deal("UnitFaceValue")), "PurchaseYTM", Num(deal("TranYTM")), "fRefPrice", Num(deal("fTranRefPrice")),
+                    "MaturityProfit", Num(deal("CapValue")), "PurchaseDate", deal("TradeDate"), "LCD", deal("PayDate"), "NCD", deal("NCD"), "MaturityDate", deal("MaturityDate"), "DayCountBasis", Num(deal("DayCountBasis")), "ValCode", If(Text(deal("ValCode")), "")}
+                Dim row As DataRow = result.NewRow()
+                For i As Integer = 0 To values.Length - 2 Step 2
+                    row(CStr(values(i))) = ToType(values(i + 1), result.Columns(CStr(values(i))).DataType)
+                Next
+                result.Rows.Add(row)
+            Next
+            result.AcceptChanges()
+            Return result
         End Function
 
         Public Function GetLNKStatusDesc(ByVal Status As String) As String Implements IRadarDerivativeService.GetLNKStatusDesc
@@ -306,14 +353,17 @@ Namespace Services
         End Function
 
         Public Function ReverseLNKEvent(ByVal ToTable As DataTable, ByVal arg1 As Boolean, ByVal RevAccDate As Date, ByVal RevMatAccDate As Date) As Boolean Implements IRadarDerivativeService.ReverseLNKEvent
-            ' Each deal ticked is marked reversed on the accounting date, so it leaves the listing, and the holding it
-            ' booked (ProcessingService.LNKEvent) leaves the fund view; True when a deal was reversed (none is when none was ticked).
+            ' Each deal ticked is marked reversed on the accounting date (a maturity on the maturity's), so it leaves the
+            ' listing, and the holding it booked (ProcessingService.LNKEvent) leaves the fund view, or, a maturity
+            ' (LNKMaturity) reversed, the holding it matured is back; True when a deal was reversed (none is when none was ticked).
             Dim reversed As Integer = 0
             For Each sent As DataRow In ToTable.Rows
                 Dim eventID As String = Text(sent("qEventTrxID"))
-                If eventID = "" OrElse StoreRows("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", eventID).Rows.Count = 0 Then Continue For
-                Upsert("pvBoAAAPositionTrnGetTrnMstExt", 1, "qEventTrxID", eventID, "ReversalFlag", 1, "RevDate", RevAccDate)
-                Delete("sp_GetDevMstFundView", "qMasterID", eventID)
+                Dim stored As DataRow = StoreRows("pvBoAAAPositionTrnGetTrnMstExt", "qEventTrxID", If(eventID, "")).Select().FirstOrDefault()
+                If eventID = "" OrElse stored Is Nothing Then Continue For
+                Dim maturity As Boolean = Same(stored("qTrnCode"), "LM")
+                Upsert("pvBoAAAPositionTrnGetTrnMstExt", 1, "qEventTrxID", eventID, "ReversalFlag", 1, "RevDate", If(maturity, RevMatAccDate, RevAccDate))
+                If maturity Then LNKHolding(Text(stored("MasterBuyID"))) Else Delete("sp_GetDevMstFundView", "qMasterID", eventID)
                 reversed += 1
             Next
             Return reversed > 0
@@ -362,10 +412,12 @@ Namespace Services
         End Function
 
         Public Function SaveLNKFoTrn(ByVal qLnkTrnID As String, ByVal qLnkOrderID As String, ByVal qFundCode As String, ByVal qCurrencyCode As String, ByVal qFloatCurrency As String, ByVal qStockCode As String, ByVal DefaultDate As Date, ByVal DefaultDate2 As Date, ByVal DefaultDate3 As Date, ByVal MaturityDate As Date, ByVal DefaultDate4 As Date, ByVal Tenor As Integer, ByVal gccAmount As Integer, ByVal PurchaseYTM As Integer, ByVal calcYTBank As Decimal, ByVal ExpiryRate As Decimal, ByVal fRefPrice As Decimal, ByVal MaturityProfit As Integer, ByVal gccWSProfit As Integer, ByVal MaturityProfit2 As Integer, ByVal gccRepresentative As String, ByVal qCPCode As String, ByVal mmRemarks As String, ByVal TrnStatus As String, ByVal nLast As Double, ByVal arg25 As String, ByVal gccInstructionID As String, ByVal TreasuryDealer As String, ByVal qCurrencyPair As String, ByVal SettCurr As String, ByVal calcParticipateRate As Integer, ByVal UnderlyingAsset As String, ByVal DayCountBasis As Integer, ByVal ValCode As String, ByVal qDerType As String, ByVal TrnCode As String, ByVal calcLNPrice As Decimal, Optional ByVal arg37 As Integer = 0, Optional ByVal arg38 As Integer = 0, Optional ByVal MaturityProfit3 As Integer = 0, Optional ByVal ConvertUnderlying As Boolean = False, Optional ByVal arg41 As Integer = 0, Optional ByVal arg42 As Integer = 0, Optional ByVal qMasterID As String = "") As Boolean Implements IRadarDerivativeService.SaveLNKFoTrn
-            ' One line of a linked note / DCI order: a new line is added, a line saved again (its id) replaced.
+            ' One line of a linked note / DCI order: a new line is added, a line saved again (its id) replaced. A maturity
+            ' (LM) dealt names the holding it matures (qMasterID), whose maturity is booked on its trade date (LNKMaturity).
             Upsert("FoLnkPositionTrn", 1, "qLnkTrnID", qLnkTrnID, "qLnkOrderID", qLnkOrderID, "qFundCode", qFundCode, "BaseCurrency", qCurrencyCode, "AltCurrency", qFloatCurrency, "qStockCode", qStockCode, "TradeDate", DefaultDate, "MaturityDate", MaturityDate, "Tenor", Tenor,
                    "OrderPrincipalAmt", gccAmount, "OrderYield", PurchaseYTM, "WSYield", calcYTBank, "SpotPrice", ExpiryRate, "StrikePrice", fRefPrice, "WSProfit", gccWSProfit, "qRepresentativeID", gccRepresentative, "qCPCode", qCPCode, "Remarks", mmRemarks,
-                   "Uploaded", TrnStatus, "qInstructionID", gccInstructionID, "TreasuryDealer", TreasuryDealer, "qCurrencyPair", qCurrencyPair, "SettCurrency", SettCurr, "fPriceMultiple", calcParticipateRate, "UnderlyingAsset", UnderlyingAsset, "ExcelBasis", DayCountBasis, "qDerType", qDerType, "qTrnCode", TrnCode, "LNPrice", calcLNPrice)
+                   "Uploaded", TrnStatus, "qInstructionID", gccInstructionID, "TreasuryDealer", TreasuryDealer, "qCurrencyPair", qCurrencyPair, "SettCurrency", SettCurr, "fPriceMultiple", calcParticipateRate, "UnderlyingAsset", UnderlyingAsset, "ExcelBasis", DayCountBasis, "qDerType", qDerType, "qTrnCode", TrnCode, "LNPrice", calcLNPrice, "MaturityMasterID", qMasterID)
+            If TrnCode = "LM" Then LNKMaturity(qMasterID, DefaultDate, DefaultDate2, ExpiryRate, ConvertUnderlying)
             Return True
         End Function
 
