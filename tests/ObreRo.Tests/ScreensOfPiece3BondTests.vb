@@ -24,11 +24,40 @@ Public Class ScreensOfPiece3BondTests
                                     End Sub)
     End Sub
 
+    ' A purchase of 500,000 MGS2027 at 99.2 for FUND01 within its limit, booked as the trade screens book it (its ID the stamp).
+    Private Shared Function BookedTrade(ByVal stamp As String) As String
+        Dim allocation As New DataTable("BondPurchaseTrn")
+        FendarenServiceRef.FendarenServices.RadarBondService.BndDTwithLimit(allocation, "MGS2027", "B", 2, New Date(2026, 12, 17), "A", True, False)
+        Dim row As DataRow = allocation.NewRow()
+        row("qFundCode") = "FUND01" : row("AllocateUnit") = 500000.0 : row("MarketValue") = 496000.0 : row("AccruedInt") = 3369.86 : row("Proceed") = 499369.86 : row("UpFlag") = "F" : row("InstructionID") = stamp
+        allocation.Rows.Add(row)
+        Return FendarenServiceRef.FendarenServices.RadarBondService.AddFoBndTransaction(allocation, "MGS2027", 1, "BP", "2", New Date(2026, 12, 17), New Date(2026, 12, 19), "MYR", 0.03D, 0.0365, "BRK01", 99.2, 99.2D, New Date(2026, 9, 30), New Date(2027, 3, 31), True, New Date(2027, 3, 31), "", "", New Date(2026, 12, 17), 99.0, 0, "", stamp, "Dealer", False, "")(0).qBndTrnID
+    End Function
+
+    ' Edit > Uploaded Trans, the trade picked and Edit: the screen shows its fund and price; Update at 99.
+    Private Shared Function EditAt99(ByVal uc As Control, ByVal trnID As String) As String
+        Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 2
+        WhenShown(Of FormRBBndUploadedTrans)(Sub(f)
+                                                 Dim view = ViewOf(f, "gcBndUploadedTrn")
+                                                 view.FocusedRowHandle = ShownIn(view, "BndBuyTrnID").IndexOf(trnID)
+                                                 view.SelectRow(view.FocusedRowHandle)
+                                                 Press(f, "btnBndEditTrn")
+                                             End Sub)
+        Press(uc, "btnUploadedTrn")
+        Dim loaded As String = ViewOf(uc, "gcBondPurchase").GetRowCellDisplayText(0, "qFundCode") & "/" & Find(Of CalcEdit)(uc, "CalcPrice").Value
+        Find(Of CalcEdit)(uc, "CalcPrice").Value = 99D
+        Press(uc, "btnBondSave")
+        Return loaded
+    End Function
+
+    ' BOND > Bond Transaction: Edit loads a trade picked from its uploaded trades and Update amends that trade.
     <Fact>
     Public Sub BondTransactionFromBondPageAlsoOffersEditAndResetKeepsIt()
         SignIn()
         Dim UC As New UcRBBondTransaction
         UC.set_Flag(True)
+        Dim stamp As String = "BT" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim trnID As String = BookedTrade(stamp), loaded As String = Nothing
         OpenTabCheckingLoad(UC, "Bond Transaction Screen", Sub()
                                                Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
@@ -37,7 +66,16 @@ Public Class ScreensOfPiece3BondTests
                                                Press(UC, "btnReset")
                                                Assert.Equal(3, mode.Properties.Items.Count)
                                                Assert.Equal(0, mode.SelectedIndex)
+                                               loaded = EditAt99(UC, trnID)
                                            End Sub)
+        Try
+            Assert.Equal("FUND01/99.2", loaded)
+            Assert.Equal({"Updated Done"}, Messages.ToArray())
+            Dim trade As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
+            Assert.Equal("500000/99/495000/F", String.Join("/", CDec(trade("FaceValue")), CDec(trade("Price")), CDec(trade("Cost")), trade("Uploaded")))
+        Finally
+            AppServer.Store.Delete("FoBndPositionTrn", "qBndTrnID", trnID)
+        End Try
     End Sub
 
     <Fact>
@@ -59,7 +97,8 @@ Public Class ScreensOfPiece3BondTests
     ' and takes a fund of the user's list into its grid (the fund's agent, AGT01, checked for bonds)
     ' with the fund's limit, and says nothing. FUND01's 6,000,000 at 99.5 (mark-up price 99.3), over that
     ' limit, is saved on OK to the breach warning with no duplicate found, stored with a breach waiting in
-    ' Breach Approval; the same deal entered again is found a duplicate, and not saved on No.
+    ' Breach Approval; the same deal entered again is found a duplicate, and not saved on No. Edit loads a trade
+    ' picked from its uploaded trades and Update amends that trade (not stored again beside it).
     <Fact>
     Public Sub BondWholeSaleTransactionFromBondPageAlsoOffersEdit()
         SignIn()
@@ -70,6 +109,7 @@ Public Class ScreensOfPiece3BondTests
         Dim saved As String() = Nothing, again As String() = Nothing
         Dim stamp As String = "WS" & DateTime.Now.Ticks.ToString().Substring(10)
         Dim trades As Func(Of DataRow()) = Function() AppServer.Store.Table("FoBndPositionTrn").Select().Where(Function(r) Convert.ToString(r("Remarks")) = stamp).ToArray()
+        Dim trnID As String = BookedTrade(stamp & "E"), loaded As String = Nothing, edited As String() = Nothing
         OpenTabCheckingLoad(UC, "Bond Transaction WholeSale Screen", Sub()
                                                          Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                          Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
@@ -118,6 +158,9 @@ Public Class ScreensOfPiece3BondTests
                                                          saved = Messages.ToArray()
                                                          deal(DialogResult.No)
                                                          again = Messages.ToArray()
+                                                         Messages.Clear()
+                                                         loaded = EditAt99(UC, trnID)
+                                                         edited = Messages.ToArray()
                                                      End Sub)
         Try
             ' (the screen's totals over the refused row's empty cells then end in its own error handling)
@@ -132,7 +175,12 @@ Public Class ScreensOfPiece3BondTests
             Assert.Equal("FUND01/MGS2030/6000000/99.5/99.3/BRK01/AB", String.Join("/", trade("qFundCode"), trade("qStockCode"), CDec(trade("FaceValue")), CDec(trade("Price")), CDec(trade("WSPrice")), trade("qCPCode"), trade("Uploaded")))
             Dim breach As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = Convert.ToString(trade("qOrderBreachID")))
             Assert.Equal("BND/P", breach("qProductType") & "/" & breach("ApprovalFlag"))
+            Assert.Equal("FUND01/99.2", loaded)
+            Assert.Equal({"Updated Done"}, edited)
+            Dim amended As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
+            Assert.Equal("500000/99/495000/F", String.Join("/", CDec(amended("FaceValue")), CDec(amended("Price")), CDec(amended("Cost")), amended("Uploaded")))
         Finally
+            AppServer.Store.Delete("FoBndPositionTrn", "qBndTrnID", trnID)
             For Each trade As DataRow In trades()
                 AppServer.Store.Delete("_FoAAABreachAprTrn", "qBreachID", trade("qOrderBreachID"))
                 AppServer.Store.Delete("_FoAAABreachDetailTrn", "qBreachID", trade("qOrderBreachID"))

@@ -25,7 +25,18 @@ Namespace RS_RadarBond
         End Sub
 
         Public Sub BndDTwithLimit(ByRef BndTrading As DataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimit
-            Channel.BndDTwithLimit(BndTrading, SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
+            ' The uploaded trades' list (a typed table, Edit's pick) goes by the operation that names its type.
+            Dim trades As dsProBndFo.FoBndPositionTrnDataTable = TryCast(BndTrading, dsProBndFo.FoBndPositionTrnDataTable)
+            If trades Is Nothing Then
+                Channel.BndDTwithLimit(BndTrading, SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
+            Else
+                Channel.BndDTwithLimitOfTrades(trades, SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
+                BndTrading = trades
+            End If
+        End Sub
+
+        Public Sub BndDTwithLimitOfTrades(ByRef BndTrading As dsProBndFo.FoBndPositionTrnDataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimitOfTrades
+            Channel.BndDTwithLimitOfTrades(BndTrading, SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
         End Sub
 
         Public Sub BondEVT(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal ImpairDate As Date, ByVal arg5 As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal arg10 As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal arg19 As Integer, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal arg25 As String, ByVal Comment As String, ByVal arg27 As String, ByVal arg28 As String, ByVal arg29 As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal arg35 As String) Implements IRadarBondService.BondEVT

@@ -87,9 +87,9 @@ Namespace Services
         End Sub
 
         Public Sub BndDTwithLimit(ByRef BndTrading As DataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimit
-            ' The allocation table the screens fill: fund, units, values and the limit and veto
+            ' The allocation table the screens fill: fund, parcel, units, values and the limit and veto
             ' columns (filled for the funds already in it).
-            For Each column As String In {"qFundCode", "qRepID", "InstructionID", "qInvType", "UpFlag"}
+            For Each column As String In {"qFundCode", "ParcID", "qRepID", "InstructionID", "qInvType", "UpFlag"}
                 If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(column, GetType(String))
             Next
             ' An amount column added to rows already there (an order picked) starts at 0 in them too.
@@ -100,6 +100,11 @@ Namespace Services
             ' the wholesale screen reads the focused row's rate as a number on each change.
             If Not BndTrading.Columns.Contains("ExchangeRate") Then BndTrading.Columns.Add(New DataColumn("ExchangeRate", GetType(Double)) With {.DefaultValue = 1.0})
             AssignVetoandLimitTable(BndTrading, SelStkCode, Mode, Tenor, ImpairDate)
+        End Sub
+
+        Public Sub BndDTwithLimitOfTrades(ByRef BndTrading As dsProBndFo.FoBndPositionTrnDataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimitOfTrades
+            ' The uploaded trades listed (Edit's pick), given the allocation table's columns as above.
+            BndDTwithLimit(CType(BndTrading, DataTable), SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
         End Sub
 
         Public Sub BondEVT(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal ImpairDate As Date, ByVal arg5 As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal arg10 As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal arg19 As Integer, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal arg25 As String, ByVal Comment As String, ByVal arg27 As String, ByVal arg28 As String, ByVal arg29 As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal arg35 As String) Implements IRadarBondService.BondEVT
@@ -404,8 +409,9 @@ Namespace Services
         End Sub
 
         Public Sub UpdateFoBndTrnbyDT(ByVal BuySell As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcPrice2 As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal FundStaffID As String) Implements IRadarBondService.UpdateFoBndTrnbyDT
-            ' Each stored order or trade sent (by qBndTrnID) takes the deal as amended on the screen;
-            ' its Uploaded flag becomes the limit check's (F, AB, BB) where the row carries one.
+            ' Each stored order or trade sent (by qBndTrnID) takes the deal as amended on the screen, its amounts
+            ' as AddFoBndTransaction stores them (CalcPrice2 the wholesale price); its Uploaded flag becomes the
+            ' limit check's (F, AB, BB) and its trade matching flag the amendment's where the row carries one.
             If Not BuySell.Columns.Contains("qBndTrnID") Then Return
             Dim value As Func(Of DataRow, String, Object) = Function(r, c) If(BuySell.Columns.Contains(c), r(c), DBNull.Value)
             For Each row As DataRow In BuySell.Rows
@@ -414,14 +420,16 @@ Namespace Services
                 Dim stored As DataRow = Table("FoBndPositionTrn").Select().FirstOrDefault(Function(r) Same(r("qBndTrnID"), trnID))
                 If trnID = "" OrElse stored Is Nothing Then Continue For
                 Upsert("FoBndPositionTrn", 1, "qBndTrnID", trnID, "qFundCode", value(row, "qFundCode"), "qStockCode", BndStock, "TradeDate", DealDate, "ValueDate", ValueDate, "PaymentDate", ValueDate,
-                       "FaceValue", value(row, "AllocateUnit"), "Price", CalcPrice, "Yield", CalcBuyYield, "Proceed", value(row, "Proceed"), "BookValue", value(row, "MarketValue"), "AccInt", value(row, "AccruedInt"),
+                       "FaceValue", value(row, "AllocateUnit"), "Price", CalcPrice, "Yield", CalcBuyYield, "Proceed", value(row, "Proceed"), "Cost", value(row, "MarketValue"), "BookValue", value(row, "MarketValue"), "AccInt", value(row, "AccruedInt"),
                        "AccruedInt", value(row, "AccruedInt"), "LCD", LCD, "NCD", NCD, "StockCurrency", SettCurr, "qCPCode", CounterParty, "CrossTrade", CrossTrade, "Remarks", MmEditRemark, "CPDealerName", DealerName,
-                       "Uploaded", If(Text(value(row, "UpFlag")) <> "", value(row, "UpFlag"), stored("Uploaded")))
+                       "WSPrice", CalcPrice2, "WSYield", CalcBuyYield, "WSProfit", Num(value(row, "WSProfit")), "WSSettledValue", Num(value(row, "WSSettledValue")), "OtherFees", Num(value(row, "OtherFees")),
+                       "Uploaded", If(Text(value(row, "UpFlag")) <> "", value(row, "UpFlag"), stored("Uploaded")), "OmgeoFlag", If(Text(value(row, "OmgeoFlag")) <> "", value(row, "OmgeoFlag"), stored("OmgeoFlag")))
             Next
         End Sub
 
         Public Sub UpdateFoBndTrnbyDTWS(ByVal DTFo As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcMargin As Decimal, ByVal calcMarginYield As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal Desc As String, ByVal AccDate As Date, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double) Implements IRadarBondService.UpdateFoBndTrnbyDTWS
-            Save(DTFo)
+            ' The wholesale trades are amended as UpdateFoBndTrnbyDT amends them, the wholesale (mark-up) price as the WS price.
+            UpdateFoBndTrnbyDT(DTFo, BndStock, SettCurr, Frequency, DealDate, ValueDate, CounterParty, CalcBuyYield, CalcPrice, PriceMax, LCD, NCD, TranMethod, CalcMargin, CrossTrade, MmEditRemark, DealerName, "")
         End Sub
 
         ''' <summary>The breach decision on the bond trade: its Uploaded code becomes the one given (AA, AC, BF, BC, OA, OC).</summary>
