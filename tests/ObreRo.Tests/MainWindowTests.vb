@@ -22,14 +22,15 @@ Public Class MainWindowTests
         Return main
     End Function
 
-    ''' <summary>Runs the main window while the step runs; the warning message it shows on Load is read and closed.</summary>
+    ''' <summary>Runs the main window while the step runs; the warning message it shows on Load is read (with the
+    ''' caption its OK button shows) and closed.</summary>
     Friend Shared Function RunMainWindow(ByVal main As FormOnePortFolioMain, ByVal stepOnMain As Action) As List(Of String)
         Dim warnings As New List(Of String)
         Dim closeWarning As New Timer With {.Interval = 100}
         AddHandler closeWarning.Tick, Sub()
                                           For Each warning As FormWarningMessage In Application.OpenForms.OfType(Of FormWarningMessage)().ToArray()
                                               If Not warning.Visible Then Continue For
-                                              warnings.Add(warning.LbSubTitle.Text & "|" & warning.mmMessage.Text)
+                                              warnings.Add(warning.LbSubTitle.Text & "|" & warning.mmMessage.Text & "|" & If(ShowsCaption(warning.BtnOK), warning.BtnOK.Text, ""))
                                               warning.BtnOK.PerformClick()
                                           Next
                                       End Sub
@@ -129,7 +130,8 @@ Public Class MainWindowTests
         Dim warnings = RunMainWindow(main, Sub()
                                            End Sub)
         Assert.True(warnings.Count = 1, "messages: " & String.Join(" | ", Messages))
-        Assert.Equal("Test system|This is a test system holding sample data only.", warnings(0))
+        ' Its OK button, 19 px high at the form's scaling, shows its caption.
+        Assert.Equal("Test system|This is a test system holding sample data only.|OK", warnings(0))
     End Sub
 
     <Fact>

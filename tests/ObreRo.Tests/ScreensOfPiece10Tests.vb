@@ -395,6 +395,8 @@ Public Class ScreensOfPiece10Tests
                                                           Dim gv As GridView = View(uc, "gcAMLTrnMonitoring")
                                                           generateShown = Find(Of Control)(uc, "btnGenerate").Visible
                                                           closeShown = gv.Columns.ColumnByName("gcCloseCase").Visible
+                                                          ' The list is best fitted: the View Breached Trn column is as wide as its button's caption.
+                                                          Assert.True(gv.Columns.ColumnByName("gcBreachTrn").Width >= TextRenderer.MeasureText("View Breached Trn", Find(Of GridControl)(uc, "gcAMLTrnMonitoring").Font).Width)
                                                           listed = ListedIn(Find(Of GridControl)(uc, "gcAMLTrnMonitoring"), "BreachSerialCode")
                                                           gv.FocusedRowHandle = listed.IndexOf(code)
                                                           Dim closeCase As Repository.RepositoryItemButtonEdit = CType(gv.Columns.ColumnByName("gcCloseCase").ColumnEdit, Repository.RepositoryItemButtonEdit)

@@ -873,6 +873,11 @@ Public Class ScreensOfPiece6Tests
                                          uc.dtpAppStartDate.EditValue = New Date(2026, 9, 1)
                                          uc.dtpAppEndDate.EditValue = New Date(2026, 9, 30)
                                          uc.btnList.PerformClick()
+                                         ' A row's Approve button, with no width of its own, is as wide as its caption.
+                                         Dim rows As DataGridView = uc.gcLoanApp.Controls.OfType(Of DataGridView)().First()
+                                         Dim approveCell As System.Drawing.Rectangle = rows.GetCellDisplayRectangle(rows.Columns("gccApprove").Index, 0, False)
+                                         Dim approveButton As System.Drawing.Rectangle = CType(GetType(DevExpress.XtraGrid.Views.Base.ColumnView).GetMethod("CellButtons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.gvLoanApp, {uc.btnApprove, approveCell}), List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, System.Drawing.Rectangle))).Single().Value
+                                         Assert.True(approveButton.Width >= TextRenderer.MeasureText("Approve", rows.Font).Width, "Approve is " & approveButton.Width & " px wide")
                                          WhenShown(Of FormRLAppApproval)(Sub(f)
                                                                              dialogCode = f.txtLoanAccCode.Text
                                                                              f.txtLoanName.Text = "Warehouse term loan"

@@ -74,6 +74,8 @@ Public Class ScreensOfPiece8Tests
         Tab(ucTemp, "Agent Commission Category", Sub()
                                                      Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
                                                      Assert.Contains("AGENTC01", ListedIn(grid, "qAgentComCategory"))
+                                                     ' Search, lower at the screen's scaling than Mono draws a caption in, shows it.
+                                                     Assert.True(ShowsCaption(Find(Of Control)(ucTemp, "BtnSearch")))
                                                      Find(Of TextEdit)(ucTemp, "TxtSearch").Text = "P8CAT"
                                                      Press(ucTemp, "BtnSearch")
                                                      Assert.Equal(New String() {"AGENCY01"}, ListedIn(grid, "qAgencyCode").ToArray())

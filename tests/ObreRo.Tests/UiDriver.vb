@@ -328,6 +328,14 @@ Public Module UiDriver
         Return values
     End Function
 
+    ''' <summary>Whether a button, drawn at the size it has, shows text inside its border (dark pixels, as its caption
+    ''' is drawn; Mono draws none in a button lower than its font's height and 9 px).</summary>
+    Public Function ShowsCaption(ByVal button As Control) As Boolean
+        Dim shot As New System.Drawing.Bitmap(button.Width, button.Height)
+        button.DrawToBitmap(shot, New System.Drawing.Rectangle(0, 0, button.Width, button.Height))
+        Return Enumerable.Range(4, button.Width - 8).Any(Function(x) Enumerable.Range(3, button.Height - 6).Any(Function(y) shot.GetPixel(x, y).GetBrightness() < 0.3F))
+    End Function
+
     ''' <summary>Loads a look-up's list with its button (Ellipsis unless told) and picks the value.</summary>
     Public Sub PickFromList(ByVal root As Control, ByVal name As String, ByVal value As Object, Optional ByVal kind As DevExpress.XtraEditors.Controls.ButtonPredefines = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis)
         Dim combo = Find(Of DevExpress.XtraEditors.LookUpEdit)(root, name)

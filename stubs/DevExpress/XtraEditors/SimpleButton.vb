@@ -1,4 +1,5 @@
-' Stand-in for the DevExpress WinForms suite: DevExpress.XtraEditors.SimpleButton (a Button; its image options show the image).
+' Stand-in for the DevExpress WinForms suite: DevExpress.XtraEditors.SimpleButton (a Button; its image options show the image;
+' its caption shows at any height).
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -33,6 +34,15 @@ Namespace DevExpress.XtraEditors
         Public Property AllowHtmlTextInToolTip As DevExpress.Utils.DefaultBoolean
         Public Property ImageLocation As ImageLocation
         Public Property ShowFocusRectangle As DevExpress.Utils.DefaultBoolean
+
+        ' Mono draws no caption in a button lower than its font's height and 9 px (as the screen's scaling leaves many);
+        ' the caption is then drawn over the button at the size it has, as the real SimpleButton draws it whatever its height.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Text <> "" AndAlso ClientSize.Height < Font.Height + 9 Then
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+            End If
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

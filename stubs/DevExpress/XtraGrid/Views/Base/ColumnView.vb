@@ -1414,18 +1414,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return DirectCast(item, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().Where(Function(b) b.Visible).ToList()
         End Function
 
-        ''' A button's width in a cell: its own, 20 where it has none.
-        Private Shared Function ButtonWidth(b As DevExpress.XtraEditors.Controls.EditorButton) As Integer
-            Return If(b.Width > 0, b.Width, 20)
+        ''' A button's width in a cell: its own, else as wide as its caption needs in the grid's font (20 at least).
+        Private Function ButtonWidth(b As DevExpress.XtraEditors.Controls.EditorButton) As Integer
+            Return If(b.Width > 0, b.Width, Math.Max(20, TextRenderer.MeasureText(If(b.Caption, ""), GridControl.Grid.Font).Width + 4))
         End Function
 
-        Friend Shared Function ButtonsWidth(item As DevExpress.XtraEditors.Repository.RepositoryItem) As Integer
+        Friend Function ButtonsWidth(item As DevExpress.XtraEditors.Repository.RepositoryItem) As Integer
             Return ShownButtons(item).Sum(Function(b) ButtonWidth(b))
         End Function
 
         ''' Where a button edit's shown buttons stand in a cell, side by side: those on the left from its left edge,
         ''' the others up to its right edge, each at its width, all narrowed alike where they don't fit.
-        Friend Shared Function CellButtons(item As DevExpress.XtraEditors.Repository.RepositoryItem, bounds As System.Drawing.Rectangle) As List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, System.Drawing.Rectangle))
+        Friend Function CellButtons(item As DevExpress.XtraEditors.Repository.RepositoryItem, bounds As System.Drawing.Rectangle) As List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, System.Drawing.Rectangle))
             Dim result As New List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, System.Drawing.Rectangle))
             Dim shown As List(Of DevExpress.XtraEditors.Controls.EditorButton) = ShownButtons(item)
             If shown.Count = 0 Then Return result
@@ -1566,7 +1566,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If buttons IsNot Nothing AndAlso buttons.Count > 0 Then
                 e.Paint(e.CellBounds, DataGridViewPaintParts.All)
                 For Each b In buttons
-                    ButtonRenderer.DrawButton(e.Graphics, b.Value, DevExpress.XtraEditors.ButtonEdit.ButtonText(b.Key), e.CellStyle.Font, False, VisualStyles.PushButtonState.Normal)
+                    ButtonRenderer.DrawButton(e.Graphics, b.Value, DevExpress.XtraEditors.ButtonEdit.ButtonText(b.Key), GridControl.Grid.Font, False, VisualStyles.PushButtonState.Normal)
                 Next
                 e.Handled = True
                 Return

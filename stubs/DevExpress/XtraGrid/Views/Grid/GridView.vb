@@ -133,17 +133,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ActiveFilterString = CStr(root.Attribute("Filter"))
         End Sub
 
-        ''' Fits the shown columns to their contents, unless they fill the grid's width.
+        ''' Fits the shown columns to their contents; where they fill the grid's width, they share it in proportion to their contents.
         Public Sub BestFitColumns()
-            If GridControl Is Nothing OrElse GridControl.MainView IsNot Me OrElse OptionsView.ColumnAutoWidth Then Return
+            If GridControl Is Nothing OrElse GridControl.MainView IsNot Me Then Return
+            Dim fill As Boolean = GridControl.Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             Try
+                If fill Then GridControl.Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 GridControl.Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
                 ' a cell's buttons are part of what it shows
                 For Each dc As DataGridViewColumn In GridControl.Grid.Columns
-                    If TypeOf dc.Tag Is GridColumn Then dc.Width = Math.Max(dc.Width, ButtonsWidth(DirectCast(dc.Tag, GridColumn).ColumnEdit))
+                    If TypeOf dc.Tag IsNot GridColumn Then Continue For
+                    dc.Width = Math.Max(dc.Width, ButtonsWidth(DirectCast(dc.Tag, GridColumn).ColumnEdit))
+                    dc.FillWeight = dc.Width / 10.0F
                 Next
             Catch ex As InvalidOperationException
             End Try
+            If fill Then GridControl.Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         End Sub
 
         Public Sub BestFitColumns(applyAutoHeight As Boolean)
