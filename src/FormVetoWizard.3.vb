@@ -413,12 +413,12 @@ Partial Public Class FormVetoWizard
 
                 Case "EditbyFund", "EditbyStock"
                     ' In edit-by-fund and edit-by-stock, the fund and stock pages are skipped.
-                    ' Going back from them lands on pgVetoSetting, and going forward lands on
-                    ' VetoPage, which holds the veto list grids.
-                    If e.Page.Name = "PgVetoFund" And e.Direction = Direction.Backward Then
+                    ' Going forward onto them lands on pgVetoSetting, which holds the veto list
+                    ' grids, and going back onto them lands on VetoPage.
+                    If e.Page.Name = "PgVetoFund" And e.Direction = Direction.Forward Then
                         e.Page = pgVetoSetting
                     End If
-                    If e.Page.Name = "PgVetoStock" And e.Direction = Direction.Forward Then
+                    If e.Page.Name = "PgVetoStock" And e.Direction = Direction.Backward Then
                         e.Page = VetoPage
                     End If
 

@@ -577,6 +577,34 @@ Public Class ScreensOfPiece3Tests
         Dim stock As DataRow = StoreRows("_VetoStock").Single(Function(r) Convert.ToString(r("VS_Veto")) = "TOBACCO")
         Assert.Equal("1155", Convert.ToString(stock("VS_StockCode")))
         Assert.Equal("admin", Convert.ToString(stock("KeyInBy")))
+        ' Edit by fund, then by stock: the fund and stock pages are skipped both ways, the veto list
+        ' shows the vetoes stored, and a veto added there is saved.
+        For Each byStock As Boolean In {False, True}
+            Dim edit As New FormVetoWizard
+            edit.init()
+            Dim pages As New List(Of String)
+            OpenDialog(edit, Sub()
+                                 Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(edit, "WizardVetoControl")
+                                 Find(Of ComboBoxEdit)(edit, "CmbVetoMode").SelectedIndex = 1
+                                 Find(Of ComboBoxEdit)(edit, "CmbStep2Edit").SelectedIndex = If(byStock, 1, 0)
+                                 Dim item As LookUpEdit = Find(Of LookUpEdit)(edit, If(byStock, "CmbStep3Stock", "CmbStep3Fund"))
+                                 TypeInto(item, If(byStock, "1155", "FUND01"))
+                                 item.EditValue = If(byStock, "Malayan Banking Berhad", "FUND01")
+                                 For Each button As String In {wizard.NextText, wizard.PreviousText, wizard.NextText}
+                                     WizardButton(wizard, button).PerformClick()
+                                     pages.Add(wizard.SelectedPage.Name)
+                                 Next
+                                 Assert.Equal({"TOBACCO"}, Cells(edit, "gcVetoListSelected", If(byStock, "VS_Veto", "VF_Veto")))
+                                 FocusRow(edit, "gcVetoList", "Ve_Veto", "GAMING")
+                                 Press(edit, "btnVetoAdd")
+                                 WizardButton(wizard, wizard.NextText).PerformClick()
+                                 pages.Add(wizard.SelectedPage.Name)
+                                 WizardButton(wizard, wizard.FinishText).PerformClick()
+                             End Sub)
+            Assert.Equal({"pgVetoSetting", "VetoPage", "pgVetoSetting", "CompletionWizardPage"}, pages.ToArray())
+        Next
+        Assert.Contains(StoreRows("_VetoFund"), Function(r) Convert.ToString(r("VF_FundCode")) = "FUND01" AndAlso Convert.ToString(r("VF_Veto")) = "GAMING")
+        Assert.Contains(StoreRows("_VetoStock"), Function(r) Convert.ToString(r("VS_StockCode")) = "1155" AndAlso Convert.ToString(r("VS_Veto")) = "GAMING")
     End Sub
 
     <Fact>
