@@ -293,22 +293,35 @@ Public Class ScreensOfPiece3Tests
                                                Assert.Contains("BNDIMP0001", holdings)
                                                Assert.DoesNotContain(ListedIn(grid, "qFundCode"), Function(f) f <> "FUND04")
                                                Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                               view.FocusedRowHandle = holdings.IndexOf("BNDIMP0001")
-                                               Dim titled As String = Nothing, stayed As Boolean = False, closed As Boolean = False
-                                               WhenShown(Of FormRBBndImpairment)(Sub(f)
-                                                                                     titled = Find(Of Label)(f, "LbSubTitle").Text
-                                                                                     Find(Of DateEdit)(f, "dtpImpairDate").DateTime = bizDate
-                                                                                     ' No price: refused.
-                                                                                     Press(f, "btnSaveImpair")
-                                                                                     stayed = f.Visible
-                                                                                     Find(Of CalcEdit)(f, "CalcPrice").EditValue = 82.5D
-                                                                                     Press(f, "btnSaveImpair")
-                                                                                     closed = Not f.Visible
-                                                                                 End Sub)
-                                               DoubleClickGrid(grid)
+                                               Dim titled As String = Nothing, stayed As Boolean = False, closed As Boolean = False, opened As Date
+                                               Dim impair = Sub(onDate As Date?, price As Decimal)
+                                                                WhenShown(Of FormRBBndImpairment)(Sub(f)
+                                                                                                      titled = Find(Of Label)(f, "LbSubTitle").Text
+                                                                                                      opened = Find(Of DateEdit)(f, "dtpImpairDate").DateTime
+                                                                                                      If onDate.HasValue Then Find(Of DateEdit)(f, "dtpImpairDate").DateTime = onDate.Value
+                                                                                                      ' No price: refused.
+                                                                                                      Press(f, "btnSaveImpair")
+                                                                                                      stayed = f.Visible
+                                                                                                      Find(Of CalcEdit)(f, "CalcPrice").EditValue = price
+                                                                                                      Press(f, "btnSaveImpair")
+                                                                                                      closed = Not f.Visible
+                                                                                                  End Sub)
+                                                                view.FocusedRowHandle = ListedIn(grid, "qMasterID").IndexOf("BNDIMP0001")
+                                                                DoubleClickGrid(grid)
+                                                            End Sub
+                                               Dim booked = Function(onDate As Date) StoreRows("BoAAAPositionTrn").Where(Function(r) Convert.ToString(r("qTrnCode")) = "BX" AndAlso Convert.ToString(r("MasterBuyID")) = "BNDIMP0001" AndAlso CDate(r("TradeDate")) = onDate).ToArray()
+                                               ' On the date the form opens with (the holding's, before the business date): booked back-dated on that date.
+                                               impair(Nothing, 81D)
+                                               Assert.True(opened < bizDate)
+                                               Assert.True(stayed AndAlso closed)
+                                               Assert.Equal(81.0, Convert.ToDouble(booked(opened).Single()("TranPrice")))
+                                               Assert.Equal({MYLanguage.Str_InvalidPriceContent, "Back Dated Bond Transaction Saved. Please roll Bond Valuation from " & opened.ToString("dd-MMM-yyyy") & "!", MYLanguage.Str_BondImpairmentdone}, Messages.ToArray())
+                                               Messages.Clear()
+                                               impair(bizDate, 82.5D)
                                                Assert.EndsWith("BNDIMP0001-FUND04-MGS2031", titled)
                                                Assert.True(stayed)
                                                Assert.True(closed)
+                                               Assert.Equal(82.5, Convert.ToDouble(booked(bizDate).Single()("TranPrice")))
                                                Assert.Equal({MYLanguage.Str_InvalidPriceContent, MYLanguage.Str_BondImpairmentdone}, Messages.ToArray())
                                                ' The list is asked again after the dialog.
                                                Assert.Contains("BNDIMP0001", ListedIn(grid, "qMasterID"))

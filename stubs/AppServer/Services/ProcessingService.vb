@@ -67,6 +67,18 @@ Namespace Services
         End Sub
 
         Public Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal p1 As String, ByVal p2 As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal p6 As String, ByVal p7 As String, ByVal v_dblNewPrice As Double, ByVal p9 As Integer, ByVal p10 As Integer, ByVal Comment As String, ByVal p12 As String, ByVal p13 As String, ByVal p14 As Integer, ByVal p15 As Integer, ByVal p16 As String, ByVal p17 As String) Implements IProcessingService.BndSaveBackDatedTransactions
+            ' A back-dated impairment (BX) is booked on its date as a current one is (RadarBondService.BondEVT): each row's
+            ' holding (BndBuyTrnID) with its units, the price, the proceeds and the gain realised, its parcel, rate and
+            ' investment type.
+            If p2 = "BX" Then
+                Dim bonds As New RadarBondService()
+                For Each row As DataRow In BndTrading.Rows
+                    bonds.BondEVT(Text(row("BndBuyTrnID")), "", Text(row("qFundCode")), p1, ImpairDate, p2, "", Num(row("AllocateUnit")), Num(row("AllocateUnit")), v_dblNewPrice, p6,
+                                  Num(row("Proceed")), Num(row("Proceed")), Num(row("AccruedInt")), ImpairDate3, ImpairDate2, ImpairDate2, "", Text(row("ParcID")), 0, "0", 0, BizDate(0, 0), LastUser(), 0, p7, Comment,
+                                  p12, p13, Text(row("ExchangeRate")), 0, 0, 0, 0, 0, Text(row("qInvType")))
+                Next
+                Return
+            End If
             SaveSent(BndTrading)
         End Sub
 

@@ -87,9 +87,10 @@ Namespace Services
         End Sub
 
         Public Sub BndDTwithLimit(ByRef BndTrading As DataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean) Implements IRadarBondService.BndDTwithLimit
-            ' The allocation table the screens fill: fund, parcel, units, values and the limit and veto
-            ' columns (filled for the funds already in it).
-            For Each column As String In {"qFundCode", "ParcID", "qRepID", "InstructionID", "qInvType", "UpFlag"}
+            ' The allocation table the screens fill: fund, parcel, the holding a row is of (BndBuyTrnID, a
+            ' sale's or impairment's), units, values and the limit and veto columns (filled for the funds
+            ' already in it).
+            For Each column As String In {"qFundCode", "ParcID", "qRepID", "InstructionID", "qInvType", "UpFlag", "BndBuyTrnID"}
                 If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(column, GetType(String))
             Next
             ' An amount column added to rows already there (an order picked) starts at 0 in them too.
