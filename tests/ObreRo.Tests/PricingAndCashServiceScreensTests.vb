@@ -250,16 +250,18 @@ Public Class PricingAndCashServiceScreensTests
     ' CASH > Non-Omnibus Placement, Settlement: the placements of the currency maturing are listed (not
     ' those of another currency), a placement saved in Cash Deal Entry maturing that day among them; three
     ' are settled, one with its interest adjusted (confirmed), the adjusted income is stored and Load All
-    ' lists the three as settled.
+    ' lists the three as settled. The deal's remarks edited in Cash Deal Entry (Edit, Update), Load All
+    ' still lists it as settled, and Settlement with it ticked settles nothing more.
     <Fact>
     Public Sub MaturingPlacementsAreSettledAndListedAsSettled()
         SignIn()
         Dim uc As New UcRCBoCashPlacement()
         Dim maturing As List(Of String) = Nothing
-        Dim reloaded As DataTable = Nothing
+        Dim reloaded As DataTable = Nothing, afterEdit As DataTable = Nothing, settling As String() = Nothing, updating As String() = Nothing
+        Dim dealEntry As New UCRCBoCashDealEntry, again As New UcRCBoCashPlacement
         Dim dealt As String = "PLD" & Guid.NewGuid().ToString("N").Substring(0, 6)
         AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", dealt, "qTrnCode", "FP", "qFundCode", "FUND01", "qStockCode", "FDP*MYR*CPP5", "qCPCode", "CPP5", "SettCurrency", "MYR", "qBankAccNo", "BANKAC01",
-                               "TradeDate", AppServer.Calendar.BizDate(0, 0).AddDays(-16), "MaturityDate", AppServer.Calendar.BizDate(0, 0), "TranYTM", 0.03, "UnitFaceValue", 200000, "Interest", 0, "CshTrnAccruedValuation", 0)
+                               "TradeDate", AppServer.Calendar.BizDate(0, 0).AddDays(-16), "MaturityDate", AppServer.Calendar.BizDate(0, 0), "TranYTM", 0.03, "UnitFaceValue", 200000, "Interest", 0, "CshTrnAccruedValuation", 0, "CustodianCode", "CUST01")
         Try
             WhileSamplePlacementsMatureToday(Sub() OpenTab(uc, "Non-Omnibus Placement", Sub()
                                                      uc.CmbCurrency.SetMyValue("MYR")
@@ -275,18 +277,46 @@ Public Class PricingAndCashServiceScreensTests
                                                      Press(uc, "btnLoadAll")
                                                      reloaded = CType(uc.grdCshTrn.DataSource, DataTable)
                                                  End Sub))
+            settling = Messages.ToArray()
+            OpenTab(dealEntry, "Placement Entry", Sub()
+                                                      OnDialog(Of FormRPCashTranListing)(Sub(f)
+                                                                                             Find(Of DateEdit)(f, "dtTradeDate").DateTime = AppServer.Calendar.BizDate(0, 0).AddDays(-16)
+                                                                                             Find(Of LookUpEdit)(f, "cmbFundCode").EditValue = "FUND01"
+                                                                                             Press(f, "btnList")
+                                                                                             Dim view As GridView = ViewOf(f, "gcCshTrn")
+                                                                                             view.FocusedRowHandle = ShownIn(view, "qEventTrxID").IndexOf(dealt)
+                                                                                             view.SelectRow(view.FocusedRowHandle)
+                                                                                             Press(f, "btnEdit")
+                                                                                         End Sub)
+                                                      Press(dealEntry, "btnEdit")
+                                                      Find(Of RichTextBox)(dealEntry, "rtbRemarks").Text = "Remarks edited"
+                                                      Answers.Enqueue(DialogResult.Yes)
+                                                      Press(dealEntry, "btnSave")
+                                                  End Sub)
+            updating = Messages.ToArray()
+            OpenTab(again, "Non-Omnibus Placement", Sub()
+                                                        again.CmbCurrency.SetMyValue("MYR")
+                                                        Press(again, "btnLoadAll")
+                                                        afterEdit = CType(again.grdCshTrn.DataSource, DataTable).Copy()
+                                                        again.GridView1.SetRowCellValue(ShownIn(again.GridView1, "qEventTrxID").IndexOf(dealt), "Selection", True)
+                                                        Press(again, "btnSettlement")
+                                                    End Sub)
         Finally
             AppServer.Store.Delete("BoCshEventTrn", "qEventTrxID", dealt)
         End Try
+        ThrowDialogFailure()
         Assert.Contains("PLSNO01", maturing)
         Assert.Contains("PLSNO02", maturing)
         Assert.DoesNotContain("PLSNO03", maturing)
-        Assert.Contains(MainMdl.MYLanguage.Str_MsgConfirmSettle & "PLSNO01, Amount : " & 1000150.0.ToString("N"), Messages)
-        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "3" & MainMdl.MYLanguage.Str_MsgSettledSuccessful, Messages)
-        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "1" & MainMdl.MYLanguage.Str_MsgInterestAdjustSuccessful, Messages)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgConfirmSettle & "PLSNO01, Amount : " & 1000150.0.ToString("N"), settling)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "3" & MainMdl.MYLanguage.Str_MsgSettledSuccessful, settling)
+        Assert.Contains(MainMdl.MYLanguage.Str_MsgTotal & "1" & MainMdl.MYLanguage.Str_MsgInterestAdjustSuccessful, settling)
         Assert.True(CBool(reloaded.Select("qEventTrxID = 'PLSNO01'")(0)("Settled")))
         Assert.True(CBool(reloaded.Select("qEventTrxID = 'PLSNO02'")(0)("Settled")))
         Assert.True(CBool(reloaded.Select("qEventTrxID = '" & dealt & "'")(0)("Settled")))
+        Assert.Contains(MainMdl.MYLanguage.Str_RecordSaved, updating)
+        Assert.True(CBool(afterEdit.Select("qEventTrxID = '" & dealt & "'")(0)("Settled")))
+        Assert.DoesNotContain(Messages, Function(m) m.EndsWith(MainMdl.MYLanguage.Str_MsgSettledSuccessful))
         Dim income As DataRow = AppServer.Store.Table("BoAAAPositionTrn").Select("qEventTrxID = 'PLSNO01'").Single()
         Assert.Equal(-150D, CDec(income("TranIncome")))
         Assert.Equal(1000150D, CDec(income("SCNetProceed")))

@@ -339,13 +339,14 @@ Namespace Services
         End Sub
 
         Public Sub RecreateCashEvent(ByVal EventCode As String, ByVal FundCode As String, ByVal ShortCode As String, ByVal dtTradeDate As Date, ByVal MaturityDate As Date, ByVal StockSecurityID As String, ByVal CurrencyCode As String, ByVal IntRate As Decimal, ByVal Amount As Double, ByVal CustodianCode As String, ByVal SourceBankAcc As String, ByVal Remarks As String, ByVal KeyInBy As String, ByVal KeyInDate As Date, ByVal TrnID As String, ByVal OverWriteAccDate As Boolean, ByVal AccDatePlace As Date, ByVal OverWriteMatAccDate As Boolean, ByVal AccDateMature As Date, ByVal AutoSettleMaturity As String, ByVal Interest As Double, ByVal Omnibus As String, ByVal CshValuationMethod As Integer) Implements IProcessingService.RecreateCashEvent
-            ' The placement (re)created as one cash event row: a new one, or the one of the TrnID given.
+            ' The placement (re)created as one cash event row: a new one, or the one of the TrnID given, which keeps its settlement (SettFlag).
             Dim sTrnID As String = If(String.IsNullOrEmpty(TrnID), Store.NextNo("CSE"), TrnID)
+            Dim sSettFlag As String = Store.Find("SettFlag", "BoCshEventTrn", "qEventTrxID", sTrnID)
             Store.Delete("BoCshEventTrn", "qEventTrxID", sTrnID)
             Store.Insert("BoCshEventTrn", "qEventTrxID", sTrnID, "qTrnCode", EventCode, "qFundCode", FundCode, "qStockCode", ShortCode, "qCPCode", StockSecurityID, "SettCurrency", CurrencyCode,
                          "TradeDate", dtTradeDate, "MaturityDate", MaturityDate, "TranYTM", IntRate, "UnitFaceValue", Amount, "CustodianCode", CustodianCode, "qBankAccNo", SourceBankAcc,
                          "Remarks", Remarks, "KeyInBy", KeyInBy, "AccDatePlace", AccDatePlace, "AccDateMature", AccDateMature, "AutoSettleMaturity", AutoSettleMaturity, "Interest", Interest,
-                         "Omnibus", Omnibus, "CshTrnAccruedValuation", CshValuationMethod)
+                         "Omnibus", Omnibus, "CshTrnAccruedValuation", CshValuationMethod, "SettFlag", sSettFlag)
         End Sub
 
         Public Sub RecreateFWDEvent(ByVal GroupID As String, ByVal MasterID As String, ByVal TransType As String, ByVal FundCode As String, ByVal dtTradeDate As Date, ByVal SpotDate As Date, ByVal MatDate As Date, ByVal AccDate As Date, ByVal FXDate As Date, ByVal KindfFX As Double, ByVal FwdPtBnk As Double, ByVal FIID As String, ByVal FwdPt As Decimal, ByVal FwdPtClient As Decimal, ByVal FwdPointBnk As Decimal, ByVal DealRate As Decimal, ByVal dbpurchasecost As Decimal, ByVal SettleBnkAmt As Double, ByVal WSProfit As Double, ByVal SettleCurr As String, ByVal StockCode As String, ByVal p21 As String, ByVal Remarks As String, ByVal DateTime As Date, ByVal KeyInBy As String, ByVal ParcelID As String, ByVal p26 As Boolean, ByVal AutoSettle As String, ByVal p28 As Boolean, ByVal HedgeTagKey As String, ByVal MasterBuyID As String, ByVal ValCode As String, ByVal OpenRefNo As String, ByVal PurchaseDate As Date, ByVal RefNo As String, ByVal RefRateClose As Decimal, ByVal DeliverFX As Integer) Implements IProcessingService.RecreateFWDEvent
