@@ -32,9 +32,18 @@ Public Class JoinedScreensTests
         SignIn()
         Dim code As String = "CJ" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         Dim ucTemp As New UcRAGCampaignSDF
+        ' Loaded and reloaded (best fitted), the list's columns fill its grid (to Mono's rounding of each share), no header cut.
+        Dim fills As Action(Of GridControl) = Sub(g)
+                                                  Dim rows As DataGridView = g.Controls.OfType(Of DataGridView)().First()
+                                                  Dim columns = rows.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).ToList()
+                                                  Dim room As Integer = rows.ClientSize.Width - If(rows.RowHeadersVisible, rows.RowHeadersWidth, 0)
+                                                  Assert.InRange(columns.Sum(Function(c) c.Width), room - columns.Count, room)
+                                                  Assert.All(columns, Sub(c) Assert.True(c.Width >= c.HeaderCell.ContentBounds.Width, c.HeaderText & " is " & c.Width & " px wide"))
+                                              End Sub
         OpenTab(ucTemp, "Campaign Setting", Sub()
                                                 Dim grid As GridControl = Find(Of GridControl)(ucTemp, "Grid_Data")
                                                 Assert.Contains("CAMPAI01", ListedIn(grid, "qCampaignCode"))
+                                                fills(grid)
                                                 WhenShown(Of FormRAGCampaignSDF)(Sub(dialog)
                                                                                      Find(Of TextEdit)(dialog, "cmbCampaignCode").Text = code
                                                                                      Find(Of TextEdit)(dialog, "cmbDescription").Text = "Year end campaign"
@@ -48,6 +57,7 @@ Public Class JoinedScreensTests
                                                                                  End Sub)
                                                 Press(ucTemp, "BtnNew")
                                                 Assert.Contains(code, ListedIn(grid, "qCampaignCode"))
+                                                fills(grid)
                                                 Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                                                 view.FocusedRowHandle = ListedIn(grid, "qCampaignCode").IndexOf(code)
                                                 Answers.Enqueue(DialogResult.Yes)

@@ -148,7 +148,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
             Catch ex As InvalidOperationException
             End Try
-            If fill Then GridControl.Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+            If fill Then
+                GridControl.Grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+                ' Mono's DataGridView fills its width again only when it lays itself out, not when the mode is set back
+                GridControl.Grid.PerformLayout()
+            End If
         End Sub
 
         Public Sub BestFitColumns(applyAutoHeight As Boolean)
