@@ -34,8 +34,9 @@ Public Class ScreensOfPiece3BondTests
         Return FendarenServiceRef.FendarenServices.RadarBondService.AddFoBndTransaction(allocation, "MGS2027", 1, "BP", "2", New Date(2026, 12, 17), New Date(2026, 12, 19), "MYR", 0.03D, 0.0365, "BRK01", 99.2, 99.2D, New Date(2026, 9, 30), New Date(2027, 3, 31), True, New Date(2027, 3, 31), "", "", New Date(2026, 12, 17), 99.0, 0, "", stamp, "Dealer", False, "")(0).qBndTrnID
     End Function
 
-    ' Edit > Uploaded Trans, the trade picked and Edit: the screen shows its fund and price; Update at 99.
-    Private Shared Function EditAt99(ByVal uc As Control, ByVal trnID As String) As String
+    ' Edit > Uploaded Trans, the trade picked and Edit: the screen shows its fund, price and room (the limit's room and the
+    ' trade's own proceeds, stored negative as a purchase's); Update at 99 (and at the units given).
+    Private Shared Function EditAt99(ByVal uc As Control, ByVal trnID As String, Optional ByVal units As Decimal = 0) As String
         Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 2
         WhenShown(Of FormRBBndUploadedTrans)(Sub(f)
                                                  Dim view = ViewOf(f, "gcBndUploadedTrn")
@@ -44,13 +45,20 @@ Public Class ScreensOfPiece3BondTests
                                                  Press(f, "btnBndEditTrn")
                                              End Sub)
         Press(uc, "btnUploadedTrn")
-        Dim loaded As String = ViewOf(uc, "gcBondPurchase").GetRowCellDisplayText(0, "qFundCode") & "/" & Find(Of CalcEdit)(uc, "CalcPrice").Value
+        Dim loaded As String = ViewOf(uc, "gcBondPurchase").GetRowCellDisplayText(0, "qFundCode") & "/" & Find(Of CalcEdit)(uc, "CalcPrice").Value & "/" & ViewOf(uc, "gcBondPurchase").GetRowCellValue(0, "MaxLimitAdj")
         Find(Of CalcEdit)(uc, "CalcPrice").Value = 99D
+        If units > 0 Then
+            Dim face As TextEdit = Find(Of TextEdit)(uc, "TxtTotalFaceValue")
+            face.Text = units.ToString()
+            GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(face, {EventArgs.Empty})
+            ViewOf(uc, "gcBondPurchase").SetRowCellValue(0, "AllocateUnit", units)
+        End If
         Press(uc, "btnBondSave")
         Return loaded
     End Function
 
-    ' BOND > Bond Transaction: Edit loads a trade picked from its uploaded trades and Update amends that trade.
+    ' BOND > Bond Transaction: Edit loads a trade picked from its uploaded trades and Update amends that trade, within
+    ' its limit kept uploaded (F); amended again to 1,600,000, over the room, it waits in Breach Approval with a breach.
     <Fact>
     Public Sub BondTransactionFromBondPageAlsoOffersEditAndResetKeepsIt()
         SignIn()
@@ -67,13 +75,20 @@ Public Class ScreensOfPiece3BondTests
                                                Assert.Equal(3, mode.Properties.Items.Count)
                                                Assert.Equal(0, mode.SelectedIndex)
                                                loaded = EditAt99(UC, trnID)
+                                               Dim trade As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
+                                               Assert.Equal("500000/99/495000/-498369.86/F/N/A", String.Join("/", CDec(trade("FaceValue")), CDec(trade("Price")), CDec(trade("Cost")), CDec(trade("Proceed")), trade("Uploaded"), trade("qOrderBreachID")))
+                                               EditAt99(UC, trnID, 1600000D)
                                            End Sub)
+        Dim amended As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
         Try
-            Assert.Equal("FUND01/99.2", loaded)
-            Assert.Equal({"Updated Done"}, Messages.ToArray())
-            Dim trade As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
-            Assert.Equal("500000/99/495000/F", String.Join("/", CDec(trade("FaceValue")), CDec(trade("Price")), CDec(trade("Cost")), trade("Uploaded")))
+            Assert.Equal("FUND01/99.2/1499369.86", loaded)
+            Assert.Equal({"Updated Done", "Updated Done"}, Messages.ToArray())
+            Assert.Equal("1600000/AB", CDec(amended("FaceValue")) & "/" & amended("Uploaded"))
+            Dim breach As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = Convert.ToString(amended("qOrderBreachID")))
+            Assert.Equal("FUND01/MGS2027/BND/P", String.Join("/", breach("qFundCode"), breach("qStockCode"), breach("qProductType"), breach("ApprovalFlag")))
         Finally
+            AppServer.Store.Delete("_FoAAABreachAprTrn", "qBreachID", amended("qOrderBreachID"))
+            AppServer.Store.Delete("_FoAAABreachDetailTrn", "qBreachID", amended("qOrderBreachID"))
             AppServer.Store.Delete("FoBndPositionTrn", "qBndTrnID", trnID)
         End Try
     End Sub
@@ -96,8 +111,8 @@ Public Class ScreensOfPiece3BondTests
     ' yet (the row's rate reads as a number), refuses FUND03, whose agent AGT02 does not hold bonds,
     ' and takes a fund of the user's list into its grid (the fund's agent, AGT01, checked for bonds)
     ' with the fund's limit, and says nothing. FUND01's 6,000,000 at 99.5 (mark-up price 99.3), over that
-    ' limit, is saved on OK to the breach warning with no duplicate found, stored with a breach waiting in
-    ' Breach Approval; the same deal entered again is found a duplicate, and not saved on No. Edit loads a trade
+    ' limit, is saved on OK to the breach warning with no duplicate found, stored with its mark-up yield and a breach
+    ' waiting in Breach Approval; the same deal entered again is found a duplicate, and not saved on No. Edit loads a trade
     ' picked from its uploaded trades and Update amends that trade (not stored again beside it).
     <Fact>
     Public Sub BondWholeSaleTransactionFromBondPageAlsoOffersEdit()
@@ -106,7 +121,7 @@ Public Class ScreensOfPiece3BondTests
         UC.Flag = True
         Dim fundShown As String = Nothing, limit As Object = Nothing, messagesSeen As String() = Nothing
         Dim vetoed As String() = Nothing, vetoedFundLeft As String = Nothing
-        Dim saved As String() = Nothing, again As String() = Nothing
+        Dim saved As String() = Nothing, again As String() = Nothing, markUpYield As Decimal
         Dim stamp As String = "WS" & DateTime.Now.Ticks.ToString().Substring(10)
         Dim trades As Func(Of DataRow()) = Function() AppServer.Store.Table("FoBndPositionTrn").Select().Where(Function(r) Convert.ToString(r("Remarks")) = stamp).ToArray()
         Dim trnID As String = BookedTrade(stamp & "E"), loaded As String = Nothing, edited As String() = Nothing
@@ -143,6 +158,7 @@ Public Class ScreensOfPiece3BondTests
                                                                         Dim markUp As CalcEdit = Find(Of CalcEdit)(UC, "calcPriceCalc")
                                                                         markUp.Value = 99.3D
                                                                         leave(markUp)
+                                                                        markUpYield = Find(Of CalcEdit)(UC, "calcMarginYield").Value
                                                                         Find(Of CalcEdit)(UC, "CalcPrice").Value = 99.5D
                                                                         Find(Of LookUpEdit)(UC, "cmbCounterParty").EditValue = "BRK01"
                                                                         Find(Of MemoEdit)(UC, "MmEditRemark").Text = stamp
@@ -173,9 +189,11 @@ Public Class ScreensOfPiece3BondTests
             Assert.StartsWith("Duplicate Trade Detected", Assert.Single(again))
             Dim trade As DataRow = Assert.Single(trades())
             Assert.Equal("FUND01/MGS2030/6000000/99.5/99.3/BRK01/AB", String.Join("/", trade("qFundCode"), trade("qStockCode"), CDec(trade("FaceValue")), CDec(trade("Price")), CDec(trade("WSPrice")), trade("qCPCode"), trade("Uploaded")))
+            Assert.True(markUpYield > 0)
+            Assert.Equal(markUpYield, CDec(trade("WSYield")))
             Dim breach As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = Convert.ToString(trade("qOrderBreachID")))
             Assert.Equal("BND/P", breach("qProductType") & "/" & breach("ApprovalFlag"))
-            Assert.Equal("FUND01/99.2", loaded)
+            Assert.Equal("FUND01/99.2/1499369.86", loaded)
             Assert.Equal({"Updated Done"}, edited)
             Dim amended As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
             Assert.Equal("500000/99/495000/F", String.Join("/", CDec(amended("FaceValue")), CDec(amended("Price")), CDec(amended("Cost")), amended("Uploaded")))

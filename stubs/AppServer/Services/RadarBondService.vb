@@ -10,7 +10,8 @@ Namespace Services
             ' One order row per fund allocated, keyed by the row's instruction number; the rows saved are returned,
             ' with what the back office books a deal by (ProcessingService.BndBackDatedTranwithUpdateStatus): the
             ' position bought (a purchase is its own, BndBuyTrnID, in the parcel ParID of the save) or the parcel
-            ' sold (the BndBuyTrnID and ParcID of the holding row sent), its amounts, fees, rate and dates.
+            ' sold (the BndBuyTrnID and ParcID of the holding row sent), its amounts, fees, rate and dates. Proceed is the
+            ' cash of the trade: a purchase's (code ending in P) paid out, stored negative, a sale's positive.
             ' Uploaded is the row's limit check (F within its limits, AB/BB breached); a breached row carries the
             ' breach it raises (qOrderBreachID, BondBreach), one within its limits N/A, as an equity order does.
             Dim result As New dsProBndFo.FoBndPositionTrnDataTable
@@ -29,7 +30,7 @@ Namespace Services
                 Dim proceed As Double = If(DTView.Columns.Contains("Proceed"), Num(row("Proceed")), cost)
                 Dim breachID As String = If(upFlag = "AB" OrElse upFlag = "BB", BondBreach(Text(row("qFundCode")), BndStock, DealDate, CalcPrice, rate, units, proceed), "N/A")
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
-                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", proceed,
+                       "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(TranType.EndsWith("P"), -proceed, proceed),
                        "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
                        "Uploaded", upFlag, "qOrderBreachID", breachID, "ValueDate", ValueDate, "CrossTrade", CrossTrade, "OrderPriceType", PriceType, "OrderPriceMax", PriceMax, "Remarks", MmEditRemark, "CPDealerName", DealerName,
                        "qBndOrderID", trnID, "ParID", If(sold, Text(value(row, "ParcID")), parID), "OrderUnitFaceValue", units, "Cost", cost, "BookValue", cost, "AccInt", accrued, "AccruedInt", accrued,
@@ -62,8 +63,14 @@ Namespace Services
         End Function
 
         Public Function AddFoBndTransactionWS(ByVal ToTable As DataTable, ByVal BndStock As String, ByVal TranMethod As String, ByVal stOrderBreachID As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal SettCurr As String, ByVal CalcCoupon As Decimal, ByVal CalcBuyYield As Decimal, ByVal CounterParty As String, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal FrontBack As Boolean, ByVal MaturityDt As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal AccDate As Date, ByVal CalcMargin As Decimal, ByVal CrossTrade As Integer, ByVal PriceType As String, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal calcMarginYield As Decimal, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double, ByVal arg34 As Boolean, ByVal arg35 As String, ByVal arg36 As Boolean) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.AddFoBndTransactionWS
-            ' The wholesale trades are booked as AddFoBndTransaction books them, the wholesale (mark-up) price as the WS price.
-            Return AddFoBndTransaction(ToTable, BndStock, TranMethod, stOrderBreachID, Frequency, DealDate, ValueDate, SettCurr, CalcCoupon, CalcBuyYield, CounterParty, CalcPrice, PriceMax, LCD, NCD, FrontBack, MaturityDt, arg17, arg18, AccDate, CalcMargin, CrossTrade, PriceType, MmEditRemark, DealerName, arg34, arg35)
+            ' The wholesale trades are booked as AddFoBndTransaction books them, the wholesale (mark-up) price as the WS price
+            ' and the mark-up yield as the WS yield, which Edit loads as the trade's mark-up yield.
+            Dim result As dsProBndFo.FoBndPositionTrnDataTable = AddFoBndTransaction(ToTable, BndStock, TranMethod, stOrderBreachID, Frequency, DealDate, ValueDate, SettCurr, CalcCoupon, CalcBuyYield, CounterParty, CalcPrice, PriceMax, LCD, NCD, FrontBack, MaturityDt, arg17, arg18, AccDate, CalcMargin, CrossTrade, PriceType, MmEditRemark, DealerName, arg34, arg35)
+            For Each trade As DataRow In result.Rows
+                trade("WSYield") = calcMarginYield
+                Upsert("FoBndPositionTrn", 1, "qBndTrnID", trade("qBndTrnID"), "WSYield", calcMarginYield)
+            Next
+            Return result
         End Function
 
         Public Sub AssignVetoandLimitTable(ByRef DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
@@ -410,8 +417,9 @@ Namespace Services
 
         Public Sub UpdateFoBndTrnbyDT(ByVal BuySell As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcPrice2 As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal FundStaffID As String) Implements IRadarBondService.UpdateFoBndTrnbyDT
             ' Each stored order or trade sent (by qBndTrnID) takes the deal as amended on the screen, its amounts
-            ' as AddFoBndTransaction stores them (CalcPrice2 the wholesale price); its Uploaded flag becomes the
-            ' limit check's (F, AB, BB) and its trade matching flag the amendment's where the row carries one.
+            ' as AddFoBndTransaction stores them (CalcPrice2 the wholesale price, a purchase's proceeds negative); its
+            ' Uploaded flag becomes the limit check's (F, AB, BB), an amendment over the limit raising its breach as a
+            ' booking does, and its trade matching flag the amendment's where the row carries one.
             If Not BuySell.Columns.Contains("qBndTrnID") Then Return
             Dim value As Func(Of DataRow, String, Object) = Function(r, c) If(BuySell.Columns.Contains(c), r(c), DBNull.Value)
             For Each row As DataRow In BuySell.Rows
@@ -419,17 +427,23 @@ Namespace Services
                 Dim trnID As String = Text(row("qBndTrnID"))
                 Dim stored As DataRow = Table("FoBndPositionTrn").Select().FirstOrDefault(Function(r) Same(r("qBndTrnID"), trnID))
                 If trnID = "" OrElse stored Is Nothing Then Continue For
+                Dim upFlag As String = If(Text(value(row, "UpFlag")), "")
+                Dim rate As Double = If(Num(value(row, "ExchangeRate")) > 0, Num(value(row, "ExchangeRate")), 1)
+                Dim breachID As Object = If(upFlag = "AB" OrElse upFlag = "BB", BondBreach(Text(value(row, "qFundCode")), BndStock, DealDate, CalcPrice, rate, Num(value(row, "AllocateUnit")), Num(value(row, "Proceed"))), stored("qOrderBreachID"))
                 Upsert("FoBndPositionTrn", 1, "qBndTrnID", trnID, "qFundCode", value(row, "qFundCode"), "qStockCode", BndStock, "TradeDate", DealDate, "ValueDate", ValueDate, "PaymentDate", ValueDate,
-                       "FaceValue", value(row, "AllocateUnit"), "Price", CalcPrice, "Yield", CalcBuyYield, "Proceed", value(row, "Proceed"), "Cost", value(row, "MarketValue"), "BookValue", value(row, "MarketValue"), "AccInt", value(row, "AccruedInt"),
+                       "FaceValue", value(row, "AllocateUnit"), "Price", CalcPrice, "Yield", CalcBuyYield, "Proceed", If(Right(Text(stored("qTrnCode")), 1) = "P", -1, 1) * Num(value(row, "Proceed")), "Cost", value(row, "MarketValue"), "BookValue", value(row, "MarketValue"), "AccInt", value(row, "AccruedInt"),
                        "AccruedInt", value(row, "AccruedInt"), "LCD", LCD, "NCD", NCD, "StockCurrency", SettCurr, "qCPCode", CounterParty, "CrossTrade", CrossTrade, "Remarks", MmEditRemark, "CPDealerName", DealerName,
                        "WSPrice", CalcPrice2, "WSYield", CalcBuyYield, "WSProfit", Num(value(row, "WSProfit")), "WSSettledValue", Num(value(row, "WSSettledValue")), "OtherFees", Num(value(row, "OtherFees")),
-                       "Uploaded", If(Text(value(row, "UpFlag")) <> "", value(row, "UpFlag"), stored("Uploaded")), "OmgeoFlag", If(Text(value(row, "OmgeoFlag")) <> "", value(row, "OmgeoFlag"), stored("OmgeoFlag")))
+                       "Uploaded", If(upFlag <> "", upFlag, stored("Uploaded")), "qOrderBreachID", breachID, "OmgeoFlag", If(Text(value(row, "OmgeoFlag")) <> "", value(row, "OmgeoFlag"), stored("OmgeoFlag")))
             Next
         End Sub
 
         Public Sub UpdateFoBndTrnbyDTWS(ByVal DTFo As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcMargin As Decimal, ByVal calcMarginYield As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal Desc As String, ByVal AccDate As Date, ByVal GlobalFundCode As String, ByVal Totalface As Double, ByVal TotalNetProceed As Double, ByVal AccInt As Double, ByVal BrokerComAmt As Double, ByVal SettValue As Double, ByVal Cost As Double, ByVal OtherFees As Double) Implements IRadarBondService.UpdateFoBndTrnbyDTWS
-            ' The wholesale trades are amended as UpdateFoBndTrnbyDT amends them, the wholesale (mark-up) price as the WS price.
+            ' The wholesale trades are amended as UpdateFoBndTrnbyDT amends them, the wholesale (mark-up) price and yield as the WS price and yield.
             UpdateFoBndTrnbyDT(DTFo, BndStock, SettCurr, Frequency, DealDate, ValueDate, CounterParty, CalcBuyYield, CalcPrice, PriceMax, LCD, NCD, TranMethod, CalcMargin, CrossTrade, MmEditRemark, DealerName, "")
+            For Each row As DataRow In DTFo.Rows
+                If row.RowState <> DataRowState.Deleted AndAlso Table("FoBndPositionTrn").Select().Any(Function(r) Same(r("qBndTrnID"), row("qBndTrnID"))) Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", row("qBndTrnID"), "WSYield", calcMarginYield)
+            Next
         End Sub
 
         ''' <summary>The breach decision on the bond trade: its Uploaded code becomes the one given (AA, AC, BF, BC, OA, OC).</summary>
