@@ -167,7 +167,8 @@ Public Class DerivativeDealScreensTests
 
     ' PRIVATE BANKING > Linked Note Deal Entry and DERIVATIVE > Linked Note Allocation (both create the
     ' screen in its front-office form): an order line without a fund is refused; with the fund the
-    ' order is saved under the note's stock code and the screen starts again.
+    ' order is saved under the note's stock code, its 120,000.75 at a yield to bank of 4.75% as
+    ' entered, and the screen starts again.
     <Fact>
     Public Sub LinkedNoteOrderIsSavedForTheFundOfEachLine()
         SignIn()
@@ -175,6 +176,9 @@ Public Class DerivativeDealScreensTests
         Dim stockCode As String = Nothing, tenor As String = Nothing, afterSave As String = Nothing
         OpenTab(uc, "Linked Note Deal Entry", Sub()
                                                   EnterLinkedNote(uc, "BRK01")
+                                                  Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcYTBank").Value = 0.0475D
+                                                  Find(Of DevExpress.XtraEditors.CalcEdit)(uc, "calcPrincipalAmt").Value = 120000.75D
+                                                  CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcLNKDeal").MainView, DevExpress.XtraGrid.Views.Base.ColumnView).SetRowCellValue(0, "PrincipalAmt", 120000.75)
                                                   tenor = Find(Of Control)(uc, "txtTenor").Text
                                                   stockCode = Find(Of Control)(uc, "txtStockCode").Text
                                                   Press(uc, "btnSave")
@@ -186,7 +190,8 @@ Public Class DerivativeDealScreensTests
         Assert.Equal("DLN*MYR*B01", stockCode)
         Assert.Equal({FendarenMultilingual.Class_EN_US.Str_InvalidFundCode & "1", FendarenMultilingual.Class_EN_US.Str_RecordSaved}, Messages.ToArray())
         Dim saved As DataRow = Assert.Single(AppServer.Store.Table("FoLnkPositionTrn").Select("qStockCode = 'DLN*MYR*B01' AND qFundCode = 'DDSF1'"))
-        Assert.Equal(150000D, CDec(saved("OrderPrincipalAmt")))
+        Assert.Equal(120000.75D, CDec(saved("OrderPrincipalAmt")))
+        Assert.Equal(0.0475D, CDec(saved("OrderYield")))
         Assert.Equal("F", CStr(saved("Uploaded")))
         Assert.Equal("", afterSave)
     End Sub
