@@ -845,7 +845,8 @@ Public Class ScreensOfPiece6Tests
     ' Loan > Approval: the Approve button of a pending application's row, clicked in the grid, opens the
     ' approval dialog on it; saved with its terms filled in, the application is approved (gone from the
     ' pending list, listed in Edit Approval) and its loan master is stored for the loan's borrower and
-    ' currency, which the other loan screens read; its Edit button opens the master's terms again.
+    ' currency, which the other loan screens read; its Edit button opens the master's terms again, as
+    ' it opens the sample approved loan LOANAC01's.
     <Fact>
     Public Sub LoanApplicationIsApproved()
         SignIn()
@@ -862,10 +863,11 @@ Public Class ScreensOfPiece6Tests
         Dim dialogCode As String = Nothing
         Dim editedFreq As Integer = -1
         Dim cutOff As List(Of String) = Nothing
-        ' the button cell of the application's row, clicked as the user clicks it
-        Dim clickCell As Action(Of String) = Sub(caption)
+        Dim sampleShown As Object() = Nothing
+        ' the button cell of an application's row, clicked as the user clicks it
+        Dim clickCell As Action(Of String, String) = Sub(caption, account)
                                                  Dim rows As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc.gcLoanApp), DataGridView)
-                                                 Dim row As Integer = ListedIn(uc.gcLoanApp, "qLoanAccCode").IndexOf(code)
+                                                 Dim row As Integer = ListedIn(uc.gcLoanApp, "qLoanAccCode").IndexOf(account)
                                                  uc.gvLoanApp.FocusedRowHandle = row
                                                  Dim column As Integer = rows.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso c.HeaderText = caption).Index
                                                  GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New DataGridViewCellMouseEventArgs(column, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
@@ -902,7 +904,7 @@ Public Class ScreensOfPiece6Tests
                                                                              f.calcPymtAmt.Value = 1870D
                                                                              f.btnSave.PerformClick()
                                                                          End Sub)
-                                         clickCell("Approve")
+                                         clickCell("Approve", code)
                                          pendingAfter = ListedIn(uc.gcLoanApp, "qLoanAccCode")
                                          uc.rgMode.SelectedIndex = 1
                                          uc.btnList.PerformClick()
@@ -912,7 +914,11 @@ Public Class ScreensOfPiece6Tests
                                                                              f.calcPymtAmt.Value = 1900D
                                                                              f.btnSave.PerformClick()
                                                                          End Sub)
-                                         clickCell(MainMdl.MYLanguage.Col_Edit)
+                                         clickCell(MainMdl.MYLanguage.Col_Edit, code)
+                                         uc.dtpAppStartDate.EditValue = New Date(2026, 1, 1)
+                                         uc.btnList.PerformClick()
+                                         WhenShown(Of FormRLAppApproval)(Sub(f) sampleShown = {f.cmbLoanType.Text, f.cmbLoanNature.Text, f.txtLoanKind.Text, f.txtLoanName.Text, f.cmbPymtFreq.Text, f.cmbIntCmpdFreq.Text, f.calcAuthorizedAmt.Value})
+                                         clickCell(MainMdl.MYLanguage.Col_Edit, "LOANAC01")
                                      End Sub)
         Assert.Equal(code, dialogCode)
         Assert.Empty(cutOff)
@@ -930,6 +936,7 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(1900D, CDec(master("PymtAmt")))
         Assert.Equal("M", CStr(master("PymtFreq")))
         Assert.Equal({String.Format(MainMdl.MYLanguage.Str_LoanApproved, code), "Record Saved"}, Messages.ToArray())
+        Assert.Equal(New Object() {"Conventional", "Syndication", "Term", "Working capital term loan", "Annually", "Annually", 10000D}, sampleShown)
     End Sub
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
