@@ -377,6 +377,7 @@ Partial Public Class FormVetoWizard
                         dvpVetoEditbyFund.Validate()
                         dvpVetoEditbyStock.Validate()
                         dvpVetoEditbyVeto.Validate()
+                        bValidate = False
                         MsgBox(MYLanguage.Str_EditModeEmptyContent, MsgBoxStyle.Exclamation, MYLanguage.Str_EditModeEmpty)
                 End Select
             End If

@@ -558,6 +558,10 @@ Public Class ScreensOfPiece3Tests
                           ' No mode chosen: the page keeps it.
                           WizardButton(wizard, wizard.NextText).PerformClick()
                           trail.Add(wizard.SelectedPage.Name)
+                          ' Edit Existing Veto with no edit mode: one message, and the page keeps it.
+                          Find(Of ComboBoxEdit)(f, "CmbVetoMode").SelectedIndex = 1
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          trail.Add(wizard.SelectedPage.Name)
                           Find(Of ComboBoxEdit)(f, "CmbVetoMode").SelectedIndex = 0
                           ' No veto chosen: the page's rule keeps it.
                           WizardButton(wizard, wizard.NextText).PerformClick()
@@ -584,7 +588,8 @@ Public Class ScreensOfPiece3Tests
                           trail.Add(wizard.SelectedPage.Name)
                           WizardButton(wizard, wizard.FinishText).PerformClick()
                       End Sub)
-        Assert.Equal({"VetoPage", "VetoPage", "PgVetoFund", "PgVetoStock", "CompletionWizardPage"}, trail.ToArray())
+        Assert.Equal({"VetoPage", "VetoPage", "VetoPage", "PgVetoFund", "PgVetoStock", "CompletionWizardPage"}, trail.ToArray())
+        Assert.Single(Messages, MYLanguage.Str_EditModeEmptyContent)
         Assert.Contains(MYLanguage.Str_VetoSavedSuccess, Messages)
         Assert.Equal({"FUND01", "FUND03"}, StoreRows("_VetoFund").Where(Function(r) Convert.ToString(r("VF_Veto")) = "TOBACCO").Select(Function(r) Convert.ToString(r("VF_FundCode"))).OrderBy(Function(c) c).ToArray())
         Dim stock As DataRow = StoreRows("_VetoStock").Single(Function(r) Convert.ToString(r("VS_Veto")) = "TOBACCO")
