@@ -221,12 +221,14 @@ Public Class ExportAndUploadScreensTests
     ' year-end balance, principal paid and interest paid, each the sum of that year's payments; with no
     ' account chosen the user is asked for one. The loan LOANAP97 shows its payment frequency (SA) and
     ' payment structure (1) as Loan Approval's lists name them, and its schedule's payments are
-    ' half-yearly, as its terms.
+    ' half-yearly, as its terms. LNAGE961, picked from the approved loans the look-up lists, is repaid
+    ' monthly from 2026-09-10 to its maturity.
     <Fact>
     Public Sub ProjectedScheduleChartsEachYearsSumsOfTheAccountsPayments()
         SignIn()
         Dim uc As New UcRLProjectedSchedule
         Dim bars As String() = Nothing, terms As String() = Nothing, payments As List(Of String) = Nothing
+        Dim offered As List(Of String) = Nothing, agedPayments As List(Of String) = Nothing
         Tab(uc, "Projected Schedule",
             Sub()
                 Press(uc, "btnProject")
@@ -239,10 +241,17 @@ Public Class ExportAndUploadScreensTests
                 Press(uc, "btnProject")
                 terms = {"lblPymtFreqInfo", "lblIntCmpdFreqInfo", "lblPymtStructureInfo"}.Select(Function(n) Find(Of Control)(uc, n).Text).ToArray()
                 payments = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcProjSchedule"), "NPD").Select(Function(d) CDate(d).ToString("yyyy-MM-dd")).ToList()
+                PickFromList(uc, "cmbLoanAccCode", "LNAGE961")
+                offered = CType(Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode").Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qLoanAccCode"))).ToList()
+                Press(uc, "btnProject")
+                agedPayments = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcProjSchedule"), "NPD").Select(Function(d) CDate(d).ToString("yyyy-MM-dd")).ToList()
             End Sub)
         Assert.Equal({"0:2027=700", "0:2028=0", "1:2027=300", "1:2028=700", "2:2027=27", "2:2028=10.5"}, bars)
         Assert.Equal({"Semi Annually", "Semi Annually", "Fixed Principal"}, terms)
         Assert.Equal({"2027-06-01", "2027-12-01", "2028-06-01", "2028-12-01"}, payments)
+        Assert.Contains("LNAGE961", offered)
+        Assert.Equal(12, agedPayments.Count)
+        Assert.Equal({"2026-09-10", "2027-08-10"}, {agedPayments.First(), agedPayments.Last()})
     End Sub
 
     ' ---- helpers ----

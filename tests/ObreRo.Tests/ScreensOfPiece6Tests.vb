@@ -668,7 +668,8 @@ Public Class ScreensOfPiece6Tests
     ' drawdown opens the loan's position: O/S Holding lists it alone for the account, its principal
     ' outstanding, and a payment installment picked from it moves the next payment date on by the
     ' loan's frequency (annual) and takes its principal off. Reversal of the installment and then the
-    ' drawdown takes them off the event list, and the account has no holding left.
+    ' drawdown takes them off the event list, and the account has no holding left. The sample loan
+    ' LNAGE961, picked in O/S Holding's look-up, is repaid from its overdue installment (10/10/2026).
     <Fact>
     Public Sub LoanDrawdownIsSaved()
         SignIn()
@@ -682,6 +683,7 @@ Public Class ScreensOfPiece6Tests
         Dim accountLoaded As String = Nothing, principalLoaded As Decimal
         Dim holdingsListed As List(Of String) = Nothing, principalListed As List(Of String) = Nothing, principalOS As String = Nothing, principalAfterPayment As String = Nothing
         Dim paymentDates As Date() = Nothing, listedAfterReversal As List(Of String) = Nothing, holdingsAfterReversal As List(Of String) = Nothing
+        Dim sampleShown As Object() = Nothing
         Dim clickLink = Sub(caption As String)
                             Dim link As LinkLabel = UiDriver.AllControls(uc).OfType(Of LinkLabel)().First(Function(l) l.Text = caption)
                             GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
@@ -772,8 +774,20 @@ Public Class ScreensOfPiece6Tests
                                                                             End Sub)
                                             clickLink("Payment Installment")
                                             uc.btnHolding.PerformClick()
+                                            WhenShown(Of FormRLLoanHolding)(Sub(f)
+                                                                                PickFromList(f, "cmbLoanAccCode", "LNAGE961")
+                                                                                f.btnList.PerformClick()
+                                                                                f.gvLoan.FocusedRowHandle = 0
+                                                                                f.btnSelect.PerformClick()
+                                                                            End Sub)
+                                            uc.btnHolding.PerformClick()
+                                            sampleShown = {uc.lblPrincipalOS.Text, uc.dtpLPD.DateTime, uc.dtpNPD.DateTime}
+                                            uc.calcPrincipalAmt.Value = 10000D
+                                            uc.calcInterestAmt.Value = 1775D
+                                            uc.mmRemarks.Text = remark & " LNAGE961"
+                                            uc.btnSave.PerformClick()
                                         End Sub)
-        Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LOANAC01", "LOANAC02", "LN2026003"})
+        Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LOANAC01", "LOANAC02", "LN2026003", "LNAGE961", "LNAGE962"})
         Assert.Equal("", fundAfterRefusal)
         Assert.Equal("USD", currency)
         Assert.Equal("Floating", intType)
@@ -798,7 +812,10 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({New Date(2026, 1, 3), New Date(2027, 1, 4)}, paymentDates)
         Assert.Empty(listedAfterReversal)
         Assert.Empty(holdingsAfterReversal)
-        Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!", "Record(s) Save!", "Reversal Done!", "Reversal Done!"}, Messages.ToArray())
+        Assert.Equal(New Object() {"355,000.00", New Date(2026, 10, 10), New Date(2026, 11, 10)}, sampleShown)
+        Dim repaid As DataRow = Assert.Single(AppServer.Store.Table("BoAAAPositionTrn").Select("Remarks = '" & remark & " LNAGE961'"))
+        Assert.Equal({"LP", "LNAGE961", "LONAGE961", "FUND02"}, {CStr(repaid("qTrnCode")), CStr(repaid("ContractNote")), CStr(repaid("qMasterID")), CStr(repaid("qFundCode"))})
+        Assert.Equal({"Please Select Loan Account Code!", "Record(s) Save!", "Record(s) Save!", "Reversal Done!", "Reversal Done!", "Record(s) Save!"}, Messages.ToArray())
     End Sub
     ' Loan > Approval: List shows the applications pending or rejected applied for within the dates,
     ' with the borrower's name, and sums them by status; Reject answered No leaves the focused one
@@ -846,7 +863,7 @@ Public Class ScreensOfPiece6Tests
     ' approval dialog on it; saved with its terms filled in, the application is approved (gone from the
     ' pending list, listed in Edit Approval) and its loan master is stored for the loan's borrower and
     ' currency, which the other loan screens read; its Edit button opens the master's terms again, as
-    ' it opens the sample approved loan LOANAC01's.
+    ' it opens the sample approved loan LOANAC01's, and LNAGE961's.
     <Fact>
     Public Sub LoanApplicationIsApproved()
         SignIn()
@@ -863,7 +880,7 @@ Public Class ScreensOfPiece6Tests
         Dim dialogCode As String = Nothing
         Dim editedFreq As Integer = -1
         Dim cutOff As List(Of String) = Nothing
-        Dim sampleShown As Object() = Nothing
+        Dim sampleShown As Object() = Nothing, agedShown As Object() = Nothing
         ' the button cell of an application's row, clicked as the user clicks it
         Dim clickCell As Action(Of String, String) = Sub(caption, account)
                                                  Dim rows As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc.gcLoanApp), DataGridView)
@@ -919,6 +936,8 @@ Public Class ScreensOfPiece6Tests
                                          uc.btnList.PerformClick()
                                          WhenShown(Of FormRLAppApproval)(Sub(f) sampleShown = {f.cmbLoanType.Text, f.cmbLoanNature.Text, f.txtLoanKind.Text, f.txtLoanName.Text, f.cmbPymtFreq.Text, f.cmbIntCmpdFreq.Text, f.calcAuthorizedAmt.Value})
                                          clickCell(MainMdl.MYLanguage.Col_Edit, "LOANAC01")
+                                         WhenShown(Of FormRLAppApproval)(Sub(f) agedShown = {f.txtLoanName.Text, f.cmbPymtFreq.Text, f.calcAuthorizedAmt.Value, f.dtpNextPymtDate.DateTime})
+                                         clickCell(MainMdl.MYLanguage.Col_Edit, "LNAGE961")
                                      End Sub)
         Assert.Equal(code, dialogCode)
         Assert.Empty(cutOff)
@@ -937,6 +956,7 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal("M", CStr(master("PymtFreq")))
         Assert.Equal({String.Format(MainMdl.MYLanguage.Str_LoanApproved, code), "Record Saved"}, Messages.ToArray())
         Assert.Equal(New Object() {"Conventional", "Syndication", "Term", "Working capital term loan", "Annually", "Annually", 10000D}, sampleShown)
+        Assert.Equal(New Object() {"Bridging loan LNAGE961", "Monthly", 365000D, New Date(2026, 10, 10)}, agedShown)
     End Sub
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
@@ -980,14 +1000,15 @@ Public Class ScreensOfPiece6Tests
     End Sub
     ' Loan > Aging Analysis: a tenor of 0 is refused; with a tenor of 7 days the ranges read 1 - 7 to
     ' > 28, and each account's payment (installment and interest) is aged by the days it is past due on
-    ' the value date, or shown as current when not due yet.
+    ' the value date, or shown as current when not due yet. LNAGE961, picked from the approved loans
+    ' the look-up lists, is 68 days past due on 17/12/2026.
     <Fact>
     Public Sub LoanPaymentsAreAgedByTenor()
         SignIn()
         Dim uc As New UcRLAgingAnalysis
         Dim afterZeroTenor As Object = "not generated"
         Dim captions As String() = Nothing
-        Dim rows As List(Of DataRow) = Nothing
+        Dim rows As List(Of DataRow) = Nothing, offered As List(Of String) = Nothing, picked As List(Of DataRow) = Nothing
         OpenTab(uc, "Aging Analysis", Sub()
                                           uc.dtpValueDate.EditValue = New Date(2026, 10, 20)
                                           uc.txtTenor.Text = "0"
@@ -997,6 +1018,11 @@ Public Class ScreensOfPiece6Tests
                                           captions = {uc.gccDaysR1.Caption, uc.gccDaysR2.Caption, uc.gccDaysR5.Caption}
                                           uc.btnGenerate.PerformClick()
                                           rows = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                          PickFromList(uc, "cmbLoanAccCode", "LNAGE961")
+                                          offered = CType(uc.cmbLoanAccCode.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qLoanAccCode"))).ToList()
+                                          uc.dtpValueDate.EditValue = New Date(2026, 12, 17)
+                                          uc.btnGenerate.PerformClick()
+                                          picked = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
                                       End Sub)
         Assert.Null(afterZeroTenor)
         Assert.Equal({"1 - 7", "8 - 14", "> 28"}, captions)
@@ -1010,5 +1036,7 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(0, CInt(current("DayPastDue")))
         Assert.Equal(5310D, CDec(current("AmtNotDue")))
         Assert.Equal(0D, CDec(current("OvrDueRange1")))
+        Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LNAGE961", "LNAGE962"})
+        Assert.Equal(68, CInt(Assert.Single(picked)("DayPastDue")))
     End Sub
 End Class
