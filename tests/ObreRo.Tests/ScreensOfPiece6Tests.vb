@@ -941,7 +941,9 @@ Public Class ScreensOfPiece6Tests
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
     ' lines do not add up to the principal is refused, one that does is saved line by line under a
-    ' new order number and the screen is cleared.
+    ' new order number and the screen is cleared. DERIVATIVE > Linked Note Allocation's List > Edit
+    ' opens the order with its yield to bank (4.85%); the order's List > Cancel (last done 4.6) marks
+    ' its line cancelled and keeps its fund and amount.
     <Fact>
     Public Sub LinkedNoteOrderIsSaved()
         SignIn()
@@ -953,7 +955,7 @@ Public Class ScreensOfPiece6Tests
                                              uc.cmbCP.SetMyValue("CPP5")
                                              uc.cmbSettCurr.SetMyValue("USD")
                                              stockCode = uc.txtStockCode.Text
-                                             uc.txtTenor.Text = "90"
+                                             uc.txtTenor.Text = "120"
                                              uc.cmbExcelBasis.SelectedIndex = 1
                                              uc.cmbUnderlyingAsset.SetMyValue("GOLD")
                                              uc.calcPrincipalAmt.Value = 400000D
@@ -961,11 +963,39 @@ Public Class ScreensOfPiece6Tests
                                              uc.gvLNKOrder.SetRowCellValue(0, uc.gccFundCode, "FUND01")
                                              uc.gvLNKOrder.SetRowCellValue(0, uc.gccOrderAmount, 500000.0)
                                              uc.mmRemakrs.Text = remark
+                                             uc.calcWSYield.Value = 0.0485D
                                              uc.btnSave.PerformClick()
                                              uc.calcPrincipalAmt.Value = 500000D
                                              uc.btnSave.PerformClick()
                                              orderAfterSave = uc.txtLnkOrderID.Text
                                          End Sub)
+        Dim orderMessages As String() = Messages.ToArray()
+        Dim orderID As String = CStr(AppServer.Store.Table("FoLnkPositionTrn").Select("Remarks = '" & remark & "'")(0)("qLnkOrderID"))
+        Dim pickOrder = Sub(f As FormLNKFoTrnListing, button As String)
+                            Dim view = ViewOf(f, "gcDCIFoTrnList")
+                            view.FocusedRowHandle = ShownIn(view, "qLnkOrderID").IndexOf(orderID)
+                            Press(f, button)
+                        End Sub
+        Dim allocation As New UCRDLNKDealEntry
+        Dim ytBank As Decimal = 0
+        OpenTab(allocation, "Linked Note Allocation", Sub()
+                                                          WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit"))
+                                                          Press(allocation, "btnList")
+                                                          ytBank = Find(Of CalcEdit)(allocation, "calcYTBank").Value
+                                                      End Sub)
+        Dim allocationMessages As String() = Messages.ToArray()
+        Dim again As New UcRDLNKOrder
+        OpenTab(again, "Linked Note Order", Sub()
+                                                WhenShown(Of FormLNKFoTrnListing)(Sub(f)
+                                                                                      WhenShown(Of FormInstructionLastDonePrice)(Sub(p)
+                                                                                                                                     Find(Of TextEdit)(p, "txtLastDonePrice").Text = "4.6"
+                                                                                                                                     Press(p, "BtnOk")
+                                                                                                                                 End Sub)
+                                                                                      Answers.Enqueue(DialogResult.Yes)
+                                                                                      pickOrder(f, "btnCancel")
+                                                                                  End Sub)
+                                                again.btnList.PerformClick()
+                                            End Sub)
         Assert.Equal("DLN*USD*CPP5", stockCode)
         Assert.Equal("", orderAfterSave)
         Dim line As DataRow = Assert.Single(AppServer.Store.Table("FoLnkPositionTrn").Select("Remarks = '" & remark & "'"))
@@ -976,7 +1006,11 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal("GOLD", CStr(line("UnderlyingAsset")))
         Assert.Equal("DLN", CStr(line("qDerType")))
         Assert.NotEqual("", CStr(line("qLnkOrderID")))
-        Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, Messages.ToArray())
+        Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, orderMessages)
+        Assert.Empty(allocationMessages)
+        Assert.Equal(0.0485D, ytBank)
+        Assert.Equal("C", CStr(line("Uploaded")))
+        Assert.Equal({MainMdl.MYLanguage.Str_ConfirmCancelOrder & " - " & orderID, MainMdl.MYLanguage.Str_OrderCancelled}, Messages.ToArray())
     End Sub
     ' Loan > Aging Analysis: a tenor of 0 is refused; with a tenor of 7 days the ranges read 1 - 7 to
     ' > 28, and each account's payment (installment and interest) is aged by the days it is past due on
