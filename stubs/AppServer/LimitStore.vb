@@ -5,7 +5,8 @@ Imports System.Globalization
 ''' What the limit, compliance and matching operations answer with. A fund's limit is the lowest
 ''' Limit_MAX of its active _Limit_FundLimitType rows (narrowed to the limit types the stock's
 ''' _Limit_StockAttribute rows name, where it has any); what is used of it is the OrderCost of the
-''' fund's and stock's FoTempWorkingTrn rows. A limit check compares that limit with the amount it
+''' fund's and stock's FoTempWorkingTrn rows, and for a bond also what the fund's booked trades in it hold
+''' (BondHeld). A limit check compares that limit with the amount it
 ''' is sent; a trade match pairs the stored broker rows (Source CSV) of FoCTMPositionTrn with the
 ''' keys it is sent.
 ''' </summary>
@@ -68,6 +69,35 @@ Public Module LimitStore
         End If
         ruleMax = rules.Min(Function(r) Num(r("Limit_MAX")))
         Return ruleMax - Used(fundCode, stockCode) - amount
+    End Function
+
+    ''' <summary>
+    ''' What the fund's booked trades in the bond hold, as the bond trade screens weigh a trade's proceeds against the
+    ''' room under its limit: the proceeds of its FoBndPositionTrn trades in the bond, a purchase's (code ending in P)
+    ''' adding and a sale's (ending in S) taking off, each counted by its size whatever sign it is stored with (its
+    ''' cost where it has none). Left out: the trades cancelled or rejected (Uploaded C, AC, BC), the orders not yet
+    ''' dealt (O, OA, OB, OK, OC), those reversed (ReversalFlag 1) and the trade being amended (exceptTrnID). A trade
+    ''' waiting in Breach Approval (AB, BB) holds its proceeds. Never below 0: sales of holdings bought before these
+    ''' trades free no room beyond the limit.
+    ''' </summary>
+    Public Function BondHeld(ByVal fundCode As String, ByVal stockCode As String, Optional ByVal exceptTrnID As String = Nothing) As Double
+        Dim held As Double = 0
+        For Each trade As DataRow In StoreRows("FoBndPositionTrn", "qFundCode", fundCode, "qStockCode", stockCode).Rows
+            Dim code As String = If(Text(trade("qTrnCode")), "").Trim().ToUpperInvariant()
+            Dim flag As String = If(trade.Table.Columns.Contains("Uploaded"), If(Text(trade("Uploaded")), ""), "").Trim().ToUpperInvariant()
+            If Not (code.EndsWith("P") OrElse code.EndsWith("S")) OrElse {"C", "AC", "BC"}.Contains(flag) OrElse flag.StartsWith("O") OrElse Reversed(trade) Then Continue For
+            If Not String.IsNullOrEmpty(exceptTrnID) AndAlso Same(trade("qBndTrnID"), exceptTrnID) Then Continue For
+            Dim proceeds As Double = If(trade.Table.Columns.Contains("Proceed"), Math.Abs(Num(trade("Proceed"))), 0)
+            If proceeds = 0 AndAlso trade.Table.Columns.Contains("Cost") Then proceeds = Math.Abs(Num(trade("Cost")))
+            held += If(code.EndsWith("P"), proceeds, -proceeds)
+        Next
+        Return Math.Max(0, held)
+    End Function
+
+    ''' <summary>The room left under the fund's limit for the bond after what its booked trades in it hold (BondHeld),
+    ''' as AvailableLimit answers it; hasRule and ruleMax as there.</summary>
+    Public Function BondRoom(ByVal fundCode As String, ByVal stockCode As String, ByRef hasRule As Boolean, ByRef ruleMax As Double, Optional ByVal exceptTrnID As String = Nothing) As Double
+        Return AvailableLimit(fundCode, stockCode, BondHeld(fundCode, stockCode, exceptTrnID), hasRule, ruleMax)
     End Function
 
     ''' <summary>

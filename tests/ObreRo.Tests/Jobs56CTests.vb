@@ -8,7 +8,8 @@ Public Class Jobs56CTests
 
     ' PORTFOLIO > Bond > Bond Deal Entry Screen (back office): FUND01's 500,000 of MGS2027 at 99.2 is saved (the
     ' rows the server answers carry what the back office books the deal by), booked there (the deal is marked
-    ' uploaded, T) as a position of its own, and Sell > List Holding of MGS2027 then lists it with its 500,000.
+    ' uploaded, T) as a position of its own, and Sell > List Holding of MGS2027 then lists it with its 500,000. The deal
+    ' and its position are taken away after: a deal booked holds room under FUND01's limit for MGS2027.
     <Fact>
     Public Sub BackOfficeBondDealIsSavedAndListedAsAParcel()
         SignIn()
@@ -32,13 +33,21 @@ Public Class Jobs56CTests
                                            WhenShown(Of FormRBBndHolding)(Sub(f) holdings = CType(Find(Of GridControl)(f, "gcBondHolding").DataSource, DataTable).Copy())
                                            Press(uc, "btnListHolding")
                                        End Sub)
-        Assert.Equal({"1 record(s) uploaded."}, messagesAtSave)
-        Dim deal As DataRow = AppServer.Store.Table("FoBndPositionTrn").Select().Single(Function(r) Convert.ToString(r("Remarks")) = remark)
-        Assert.Equal("T", Convert.ToString(deal("Uploaded")))
-        Dim parcel As DataRow = holdings.Select().Single(Function(r) Convert.ToString(r("qMasterID")) = Convert.ToString(deal("BndBuyTrnID")))
-        Assert.Equal("FUND01", Convert.ToString(parcel("qFundCode")))
-        Assert.Equal(500000.0, CDbl(parcel("TTLUnit")))
-        Assert.Equal(Convert.ToString(deal("ParID")), Convert.ToString(parcel("ParcelID")))
+        Try
+            Assert.Equal({"1 record(s) uploaded."}, messagesAtSave)
+            Dim deal As DataRow = AppServer.Store.Table("FoBndPositionTrn").Select().Single(Function(r) Convert.ToString(r("Remarks")) = remark)
+            Assert.Equal("T", Convert.ToString(deal("Uploaded")))
+            Dim parcel As DataRow = holdings.Select().Single(Function(r) Convert.ToString(r("qMasterID")) = Convert.ToString(deal("BndBuyTrnID")))
+            Assert.Equal("FUND01", Convert.ToString(parcel("qFundCode")))
+            Assert.Equal(500000.0, CDbl(parcel("TTLUnit")))
+            Assert.Equal(Convert.ToString(deal("ParID")), Convert.ToString(parcel("ParcelID")))
+        Finally
+            For Each deal As DataRow In AppServer.Store.Table("FoBndPositionTrn").Select().Where(Function(r) Convert.ToString(r("Remarks")) = remark).ToArray()
+                AppServer.Store.Delete("BoAAAPositionMstHst", "qMasterID", deal("BndBuyTrnID"))
+                AppServer.Store.Delete("BoAAAPositionTrn", "MasterBuyID", deal("BndBuyTrnID"))
+            Next
+            AppServer.Store.Delete("FoBndPositionTrn", "Remarks", remark)
+        End Try
     End Sub
 
     ' BOND > Bond Transaction, Sell: List Holding of MGS2030 offers FUND02's parcel BAPCL0201 (BAMST0201, the

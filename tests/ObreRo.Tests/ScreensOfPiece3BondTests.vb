@@ -34,19 +34,20 @@ Public Class ScreensOfPiece3BondTests
         Return FendarenServiceRef.FendarenServices.RadarBondService.AddFoBndTransaction(allocation, "MGS2027", 1, "BP", "2", New Date(2026, 12, 17), New Date(2026, 12, 19), "MYR", 0.03D, 0.0365, "BRK01", 99.2, 99.2D, New Date(2026, 9, 30), New Date(2027, 3, 31), True, New Date(2027, 3, 31), "", "", New Date(2026, 12, 17), 99.0, 0, "", stamp, "Dealer", False, "")(0).qBndTrnID
     End Function
 
-    ' Edit > Uploaded Trans, the trade picked and Edit: the screen shows its fund, price and room (the limit's room and the
-    ' trade's own proceeds, stored negative as a purchase's); Update at 99 (and at the units given).
-    Private Shared Function EditAt99(ByVal uc As Control, ByVal trnID As String, Optional ByVal units As Decimal = 0) As String
+    ' Edit > Uploaded Trans, the trade picked and Edit: the screen shows its fund, price and room (the room the server
+    ' answers for the fund and bond, which holds the trade's own proceeds, and those proceeds added back: the room
+    ' before that trade); Update at the price (and at the units given).
+    Private Shared Function EditAt(ByVal uc As Control, ByVal trnID As String, ByVal price As Decimal, Optional ByVal units As Decimal = 0) As String
         Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 2
         WhenShown(Of FormRBBndUploadedTrans)(Sub(f)
                                                  Dim view = ViewOf(f, "gcBndUploadedTrn")
-                                                 view.FocusedRowHandle = ShownIn(view, "BndBuyTrnID").IndexOf(trnID)
+                                                 view.FocusedRowHandle = ShownIn(view, "qBndTrnID").IndexOf(trnID)
                                                  view.SelectRow(view.FocusedRowHandle)
                                                  Press(f, "btnBndEditTrn")
                                              End Sub)
         Press(uc, "btnUploadedTrn")
         Dim loaded As String = ViewOf(uc, "gcBondPurchase").GetRowCellDisplayText(0, "qFundCode") & "/" & Find(Of CalcEdit)(uc, "CalcPrice").Value & "/" & ViewOf(uc, "gcBondPurchase").GetRowCellValue(0, "MaxLimitAdj")
-        Find(Of CalcEdit)(uc, "CalcPrice").Value = 99D
+        Find(Of CalcEdit)(uc, "CalcPrice").Value = price
         If units > 0 Then
             Dim face As TextEdit = Find(Of TextEdit)(uc, "TxtTotalFaceValue")
             face.Text = units.ToString()
@@ -57,8 +58,36 @@ Public Class ScreensOfPiece3BondTests
         Return loaded
     End Function
 
+    Private Shared Function EditAt99(ByVal uc As Control, ByVal trnID As String, Optional ByVal units As Decimal = 0) As String
+        Return EditAt(uc, trnID, 99D, units)
+    End Function
+
+    ' The sample sale BNDC03 (FUND01 sells 5,000,000 MGS2030 at 101.25) amended in Edit at 101.40: a sale uses no limit
+    ' (the server answers 0, LimitFlag off, and the screen then takes its proceeds as its limit), so it is updated and
+    ' stays uploaded (F) with no breach. Answers what Edit showed, the messages and the trade stored; the sample trade
+    ' is put back as it was.
+    Private Shared Function SaleAmendedAt10140(ByVal uc As Control) As String
+        Dim store As DataTable = AppServer.Store.Table("FoBndPositionTrn")
+        Dim before As Object() = store.Select("qBndTrnID = 'BNDC03'").Single().ItemArray
+        Dim breaches As Integer = AppServer.Store.Table("_FoAAABreachAprTrn").Rows.Count
+        Try
+            Messages.Clear()
+            Dim loaded As String = EditAt(uc, "BNDC03", 101.4D)
+            Dim sale As DataRow = store.Select("qBndTrnID = 'BNDC03'").Single()
+            Return String.Join("/", loaded, String.Join("|", Messages), CDec(sale("Price")), CDec(sale("Proceed")), sale("Uploaded"), sale("qOrderBreachID"), AppServer.Store.Table("_FoAAABreachAprTrn").Rows.Count - breaches)
+        Finally
+            Dim sale As DataRow = store.Select("qBndTrnID = 'BNDC03'").Single()
+            For i As Integer = 0 To store.Columns.Count - 1
+                sale(i) = If(i < before.Length, before(i), DBNull.Value)
+            Next
+        End Try
+    End Function
+
     ' BOND > Bond Transaction: Edit loads a trade picked from its uploaded trades and Update amends that trade, within
-    ' its limit kept uploaded (F); amended again to 1,600,000, over the room, it waits in Breach Approval with a breach.
+    ' its limit kept uploaded (F); amended again to 1,600,000, over the room FUND01's 1,000,000 limit leaves it, it waits
+    ' in Breach Approval with a breach (issue 88 item 1). A second buy of 600,000 then finds the room that amended trade
+    ' leaves (none: the limit less its proceeds) and, saved on OK to the breach warning, waits with a breach of its own.
+    ' The sample sale BNDC03 amended in Edit at 101.40 stays uploaded with no breach (issue 88 item 2).
     <Fact>
     Public Sub BondTransactionFromBondPageAlsoOffersEditAndResetKeepsIt()
         SignIn()
@@ -66,6 +95,8 @@ Public Class ScreensOfPiece3BondTests
         UC.set_Flag(True)
         Dim stamp As String = "BT" & DateTime.Now.Ticks.ToString().Substring(10)
         Dim trnID As String = BookedTrade(stamp), loaded As String = Nothing
+        Dim room As Object = Nothing, editsSaid As String() = Nothing, secondSaved As String() = Nothing, saleAmended As String = Nothing
+        Dim second As Func(Of DataRow()) = Function() AppServer.Store.Table("FoBndPositionTrn").Select().Where(Function(r) Convert.ToString(r("Remarks")) = stamp & "B").ToArray()
         OpenTabCheckingLoad(UC, "Bond Transaction Screen", Sub()
                                                Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
@@ -78,18 +109,41 @@ Public Class ScreensOfPiece3BondTests
                                                Dim trade As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
                                                Assert.Equal("500000/99/495000/-498369.86/F/N/A", String.Join("/", CDec(trade("FaceValue")), CDec(trade("Price")), CDec(trade("Cost")), CDec(trade("Proceed")), trade("Uploaded"), trade("qOrderBreachID")))
                                                EditAt99(UC, trnID, 1600000D)
+                                               editsSaid = Messages.ToArray()
+                                               mode.SelectedIndex = 1
+                                               mode.SelectedIndex = 0
+                                               Jobs56CTests.EnterDeal(UC, "MGS2027", "600000", 99.2D, stamp & "B")
+                                               Dim view = ViewOf(UC, "gcBondPurchase")
+                                               view.FocusedRowHandle = 0
+                                               view.SetRowCellValue(0, "qFundCode", "FUND01")
+                                               view.SetRowCellValue(0, "AllocateUnit", 600000D)
+                                               room = view.GetRowCellValue(0, "MaxLimit")
+                                               Messages.Clear()
+                                               Answers.Enqueue(DialogResult.OK)
+                                               Press(UC, "btnBondSave")
+                                               secondSaved = Messages.ToArray()
+                                               saleAmended = SaleAmendedAt10140(UC)
                                            End Sub)
         Dim amended As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
         Try
-            Assert.Equal("FUND01/99.2/1499369.86", loaded)
-            Assert.Equal({"Updated Done", "Updated Done"}, Messages.ToArray())
+            Assert.Equal("FUND01/99.2/1000000", loaded)
+            Assert.Equal({"Updated Done", "Updated Done"}, editsSaid)
             Assert.Equal("1600000/AB", CDec(amended("FaceValue")) & "/" & amended("Uploaded"))
             Dim breach As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = Convert.ToString(amended("qOrderBreachID")))
             Assert.Equal("FUND01/MGS2027/BND/P", String.Join("/", breach("qFundCode"), breach("qStockCode"), breach("qProductType"), breach("ApprovalFlag")))
+            Assert.Equal(1000000D + CDec(amended("Proceed")), Math.Round(CDec(room), 2))
+            Assert.Equal({MYLanguage.Str_TrnBreachContinue, "1 record(s) uploaded."}, secondSaved)
+            Dim secondTrade As DataRow = Assert.Single(second())
+            Assert.Equal("600000/AB", CDec(secondTrade("FaceValue")) & "/" & secondTrade("Uploaded"))
+            Assert.Equal("P", Convert.ToString(AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = Convert.ToString(secondTrade("qOrderBreachID")))("ApprovalFlag")))
+            Assert.Equal("FUND01/101.25/0/Updated Done/101.4/5168301.37/F/N/A/0", saleAmended)
         Finally
-            AppServer.Store.Delete("_FoAAABreachAprTrn", "qBreachID", amended("qOrderBreachID"))
-            AppServer.Store.Delete("_FoAAABreachDetailTrn", "qBreachID", amended("qOrderBreachID"))
+            For Each trade As DataRow In {amended}.Concat(second())
+                AppServer.Store.Delete("_FoAAABreachAprTrn", "qBreachID", trade("qOrderBreachID"))
+                AppServer.Store.Delete("_FoAAABreachDetailTrn", "qBreachID", trade("qOrderBreachID"))
+            Next
             AppServer.Store.Delete("FoBndPositionTrn", "qBndTrnID", trnID)
+            AppServer.Store.Delete("FoBndPositionTrn", "Remarks", stamp & "B")
         End Try
     End Sub
 
@@ -121,10 +175,10 @@ Public Class ScreensOfPiece3BondTests
         UC.Flag = True
         Dim fundShown As String = Nothing, limit As Object = Nothing, messagesSeen As String() = Nothing
         Dim vetoed As String() = Nothing, vetoedFundLeft As String = Nothing
-        Dim saved As String() = Nothing, again As String() = Nothing, markUpYield As Decimal
+        Dim saved As String() = Nothing, again As String() = Nothing, markUpYield As Decimal, heldThen As Double
         Dim stamp As String = "WS" & DateTime.Now.Ticks.ToString().Substring(10)
         Dim trades As Func(Of DataRow()) = Function() AppServer.Store.Table("FoBndPositionTrn").Select().Where(Function(r) Convert.ToString(r("Remarks")) = stamp).ToArray()
-        Dim trnID As String = BookedTrade(stamp & "E"), loaded As String = Nothing, edited As String() = Nothing
+        Dim trnID As String = BookedTrade(stamp & "E"), loaded As String = Nothing, edited As String() = Nothing, saleAmended As String = Nothing
         OpenTabCheckingLoad(UC, "Bond Transaction WholeSale Screen", Sub()
                                                          Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(UC, "CmbBndTranMode")
                                                          Assert.Equal(New String() {MYLanguage.Str_Buy, MYLanguage.Str_Sell, MYLanguage.Str_Edit}, mode.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
@@ -146,6 +200,7 @@ Public Class ScreensOfPiece3BondTests
                                                          view.SetRowCellValue(0, "qFundCode", "FUND01")
                                                          fundShown = view.GetRowCellDisplayText(0, "qFundCode")
                                                          limit = view.GetRowCellValue(0, "MaxLimit")
+                                                         heldThen = AppServer.LimitStore.BondHeld("FUND01", "MGS2030")
                                                          messagesSeen = Messages.ToArray()
                                                          Dim deal = Sub(answer As DialogResult)
                                                                         mode.SelectedIndex = 1
@@ -177,6 +232,7 @@ Public Class ScreensOfPiece3BondTests
                                                          Messages.Clear()
                                                          loaded = EditAt99(UC, trnID)
                                                          edited = Messages.ToArray()
+                                                         saleAmended = SaleAmendedAt10140(UC)
                                                      End Sub)
         Try
             ' (the screen's totals over the refused row's empty cells then end in its own error handling)
@@ -184,7 +240,9 @@ Public Class ScreensOfPiece3BondTests
             Assert.Equal("", vetoedFundLeft)
             Assert.Empty(messagesSeen)
             Assert.Equal("FUND01", fundShown)
-            Assert.Equal(5000000D, CDec(limit))
+            ' FUND01's limit for MGS2030 is 5,000,000; the sample trades it has booked in MGS2030 hold more than that.
+            Assert.Equal(Math.Round(5000000D - CDec(heldThen), 2), Math.Round(CDec(limit), 2))
+            Assert.True(CDec(limit) < 0)
             Assert.Equal({MYLanguage.Str_TrnBreachContinue, "1 record(s) uploaded."}, saved)
             Assert.StartsWith("Duplicate Trade Detected", Assert.Single(again))
             Dim trade As DataRow = Assert.Single(trades())
@@ -193,8 +251,9 @@ Public Class ScreensOfPiece3BondTests
             Assert.Equal(markUpYield, CDec(trade("WSYield")))
             Dim breach As DataRow = AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = Convert.ToString(trade("qOrderBreachID")))
             Assert.Equal("BND/P", breach("qProductType") & "/" & breach("ApprovalFlag"))
-            Assert.Equal("FUND01/99.2/1499369.86", loaded)
+            Assert.Equal("FUND01/99.2/1000000", loaded)
             Assert.Equal({"Updated Done"}, edited)
+            Assert.Equal("FUND01/101.25/0/Updated Done/101.4/5168301.37/F/N/A/0", saleAmended)
             Dim amended As DataRow = Assert.Single(AppServer.Store.Table("FoBndPositionTrn").Select("qBndTrnID = '" & trnID & "'"))
             Assert.Equal("500000/99/495000/F", String.Join("/", CDec(amended("FaceValue")), CDec(amended("Price")), CDec(amended("Cost")), amended("Uploaded")))
         Finally

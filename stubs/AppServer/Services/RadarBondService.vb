@@ -28,7 +28,7 @@ Namespace Services
                 Dim upFlag As String = If(Text(value(row, "UpFlag")), "")
                 Dim rate As Double = If(Num(value(row, "ExchangeRate")) > 0, Num(value(row, "ExchangeRate")), 1)
                 Dim proceed As Double = If(DTView.Columns.Contains("Proceed"), Num(row("Proceed")), cost)
-                Dim breachID As String = If(upFlag = "AB" OrElse upFlag = "BB", BondBreach(Text(row("qFundCode")), BndStock, DealDate, CalcPrice, rate, units, proceed), "N/A")
+                Dim breachID As String = If(upFlag = "AB" OrElse upFlag = "BB", BondBreach(Text(row("qFundCode")), BndStock, DealDate, CalcPrice, rate, units, proceed, trnID), "N/A")
                 Insert("FoBndPositionTrn", "qBndTrnID", trnID, "qFundCode", Text(row("qFundCode")), "qStockCode", BndStock, "qTrnCode", TranType, "TradeDate", DealDate, "PaymentDate", ValueDate,
                        "FaceValue", units, "OrderQty", units, "Price", CalcPrice, "OrderPrice", CalcPrice, "Proceed", If(TranType.EndsWith("P"), -proceed, proceed),
                        "Coupon", Coupon, "Yield", CalcBuyYield, "MaturityDate", MaturityDate, "StockCurrency", StockCurrency, "qCPCode", CounterParty, "KeyInBy", DealerName,
@@ -47,14 +47,16 @@ Namespace Services
         ''' The breach a bond trade over its limit raises, as an equity order over its limit gets one on its save: a
         ''' new breach ID (BRTn) whose approval row waits (P) for Breach Approval under BND (an allocation breach,
         ''' ALO) with the trade's fund, stock, date, price, rate and face value, and a detail row for each limit of
-        ''' the fund that its proceeds exceed (LimitStore.BreachDetails, as the equity limit breaches list them).
+        ''' the fund that its proceeds exceed together with what the fund's other booked trades in the bond hold
+        ''' (BondHeld, the trade itself, trnID, left out: an amendment replaces it), as LimitStore.BreachDetails lists
+        ''' the equity limit breaches.
         ''' </summary>
-        Private Function BondBreach(ByVal fundCode As String, ByVal stockCode As String, ByVal tradeDate As Date, ByVal price As Double, ByVal rate As Double, ByVal units As Double, ByVal proceed As Double) As String
+        Private Function BondBreach(ByVal fundCode As String, ByVal stockCode As String, ByVal tradeDate As Date, ByVal price As Double, ByVal rate As Double, ByVal units As Double, ByVal proceed As Double, ByVal trnID As String) As String
             Dim breachID As String = NextNo("BRT")
             Dim keyedBy As String = LastUser()
             Insert("_FoAAABreachAprTrn", "qBreachID", breachID, "TradeDate", tradeDate.Date, "qFundCode", fundCode, "qStockCode", stockCode, "qProductType", "BND", "BreachType", "ALO", "Price", price,
                    "ExchangeRate", rate, "FaceValue", units, "ApprovalFlag", "P", "Remarks", "N/A", "ApprovedTime", New Date(3000, 1, 1), "ApprovedBy", "N/A", "KeyInBy", keyedBy, "KeyInDate", Now)
-            For Each breach As DataRow In BreachDetails(Nothing, fundCode, stockCode, proceed).Rows
+            For Each breach As DataRow In BreachDetails(Nothing, fundCode, stockCode, BondHeld(fundCode, stockCode, trnID) + Math.Abs(proceed)).Rows
                 Dim attribute As DataRow = StoreRows("_Limit_StockAttribute", "qStockCode", stockCode, "LimitType", Text(breach("LimitType"))).Rows.Cast(Of DataRow)().FirstOrDefault()
                 Insert("_FoAAABreachDetailTrn", "qBreachID", breachID, "qFundCode", fundCode, "qStockCode", stockCode, "LimitType", breach("LimitType"), "Attribute", If(attribute Is Nothing, "", Text(attribute("Attribute"))),
                        "RuleMax", breach("RuleMax"), "OrderUsed", Num(breach("OrderUsed")) + Num(breach("OrderAmount")), "KeyInBy", keyedBy, "KeyInDate", Now)
@@ -74,8 +76,12 @@ Namespace Services
         End Function
 
         Public Sub AssignVetoandLimitTable(ByRef DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
-            ' Each fund's NAV (latest) and room under its limits for the bond (no rule: no limit) in
-            ' the fund's currency at rate 1; the veto passes.
+            ' Each fund's NAV (latest) and, in the fund's currency at rate 1, its limit for the trade mode sent (TrnMode:
+            ' "S" a sale, anything else a purchase); the veto passes. A purchase gets the room its limits leave for the
+            ' bond after what its booked trades in the bond hold (BondRoom; no rule: no limit), as MaxLimit, MaxLimitAdj
+            ' and Threshold, LimitFlag telling whether a rule is set. A sale uses no limit: MaxLimit 0 with LimitFlag
+            ' off, as the screens take a sale's (they then set its limit to its proceeds), and MaxLimitAdj and Threshold
+            ' its own proceeds, which the save's limit check compares it with.
             For Each column As String In {"Veto", "VetoErr"}
                 If Not DTSelect.Columns.Contains(column) Then DTSelect.Columns.Add(column, GetType(String))
             Next
@@ -84,12 +90,21 @@ Namespace Services
             Next
             If Not DTSelect.Columns.Contains("LimitFlag") Then DTSelect.Columns.Add("LimitFlag", GetType(Boolean))
             If Not DTSelect.Columns.Contains("qFundCode") Then Return
-            FillLimitRoom(DTSelect, BndStock)
+            Dim sale As Boolean = String.Equals(If(TrnMode, "").Trim(), "S", StringComparison.OrdinalIgnoreCase)
             For Each row As DataRow In DTSelect.Rows
                 If row.RowState = DataRowState.Deleted OrElse Text(row("qFundCode")) = "" Then Continue For
+                Dim fundCode As String = Text(row("qFundCode"))
+                If IsDBNull(row("Proceed")) Then row("Proceed") = 0
+                Dim hasRule As Boolean, ruleMax As Double
+                Dim room As Double = If(sale, Math.Abs(Num(row("Proceed"))), BondRoom(fundCode, BndStock, hasRule, ruleMax))
+                row("NAV") = LatestNav(fundCode)
+                row("MaxLimit") = If(sale, 0, room)
+                row("MaxLimitAdj") = room
+                row("Threshold") = room
+                row("ExchangeRate") = 1
+                row("LimitFlag") = Not sale AndAlso hasRule
                 row("Veto") = "True"
                 row("VetoErr") = ""
-                If IsDBNull(row("Proceed")) Then row("Proceed") = 0
             Next
         End Sub
 
@@ -104,7 +119,7 @@ Namespace Services
             For Each column As String In {"AllocateUnit", "TTLUnit", "MarketValue", "WSCost", "PricetoClient", "YieldtoClient", "Proceed", "AccruedInt", "OtherFees", "Adjustment", "WSProfit", "WSSettledValue", "UnitFaceValue"}
                 If Not BndTrading.Columns.Contains(column) Then BndTrading.Columns.Add(New DataColumn(column, GetType(Double)) With {.DefaultValue = 0.0})
             Next
-            ' A row the screen adds before its fund is chosen is at rate 1, as every fund is (FillLimitRoom):
+            ' A row the screen adds before its fund is chosen is at rate 1, as every fund is (AssignVetoandLimitTable):
             ' the wholesale screen reads the focused row's rate as a number on each change.
             If Not BndTrading.Columns.Contains("ExchangeRate") Then BndTrading.Columns.Add(New DataColumn("ExchangeRate", GetType(Double)) With {.DefaultValue = 1.0})
             AssignVetoandLimitTable(BndTrading, SelStkCode, Mode, Tenor, ImpairDate)
@@ -430,7 +445,7 @@ Namespace Services
                 If trnID = "" OrElse stored Is Nothing Then Continue For
                 Dim upFlag As String = If(Text(value(row, "UpFlag")), "")
                 Dim rate As Double = If(Num(value(row, "ExchangeRate")) > 0, Num(value(row, "ExchangeRate")), 1)
-                Dim breachID As Object = If(upFlag = "AB" OrElse upFlag = "BB", BondBreach(Text(value(row, "qFundCode")), BndStock, DealDate, CalcPrice, rate, Num(value(row, "AllocateUnit")), Num(value(row, "Proceed"))), stored("qOrderBreachID"))
+                Dim breachID As Object = If(upFlag = "AB" OrElse upFlag = "BB", BondBreach(Text(value(row, "qFundCode")), BndStock, DealDate, CalcPrice, rate, Num(value(row, "AllocateUnit")), Num(value(row, "Proceed")), trnID), stored("qOrderBreachID"))
                 Upsert("FoBndPositionTrn", 1, "qBndTrnID", trnID, "qFundCode", value(row, "qFundCode"), "qStockCode", BndStock, "TradeDate", DealDate, "ValueDate", ValueDate, "PaymentDate", ValueDate,
                        "FaceValue", value(row, "AllocateUnit"), "Price", CalcPrice, "Yield", CalcBuyYield, "Proceed", If(Right(Text(stored("qTrnCode")), 1) = "P", -1, 1) * Num(value(row, "Proceed")), "Cost", value(row, "MarketValue"), "BookValue", value(row, "MarketValue"), "AccInt", value(row, "AccruedInt"),
                        "AccruedInt", value(row, "AccruedInt"), "LCD", LCD, "NCD", NCD, "StockCurrency", SettCurr, "qCPCode", CounterParty, "CrossTrade", CrossTrade, "Remarks", MmEditRemark, "CPDealerName", DealerName,
