@@ -94,12 +94,6 @@ Public Module LimitStore
         Return Math.Max(0, held)
     End Function
 
-    ''' <summary>The room left under the fund's limit for the bond after what its booked trades in it hold (BondHeld),
-    ''' as AvailableLimit answers it; hasRule and ruleMax as there.</summary>
-    Public Function BondRoom(ByVal fundCode As String, ByVal stockCode As String, ByRef hasRule As Boolean, ByRef ruleMax As Double, Optional ByVal exceptTrnID As String = Nothing) As Double
-        Return AvailableLimit(fundCode, stockCode, BondHeld(fundCode, stockCode, exceptTrnID), hasRule, ruleMax)
-    End Function
-
     ''' <summary>
     ''' The breaches of the amount against the fund's limits for the stock: one row per limit the
     ''' used amount and the new one exceed, none when within every limit. With a source table,

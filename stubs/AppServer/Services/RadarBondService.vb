@@ -78,7 +78,7 @@ Namespace Services
         Public Sub AssignVetoandLimitTable(ByRef DTSelect As DataTable, ByVal BndStock As String, ByVal TrnMode As String, ByVal Days As Integer, ByVal DealDate As Date, Optional ByVal CrossTrade As String = "A", Optional ByVal chkCrossTrade As Boolean = False, Optional ByVal arg7 As Boolean = False) Implements IRadarBondService.AssignVetoandLimitTable
             ' Each fund's NAV (latest) and, in the fund's currency at rate 1, its limit for the trade mode sent (TrnMode:
             ' "S" a sale, anything else a purchase); the veto passes. A purchase gets the room its limits leave for the
-            ' bond after what its booked trades in the bond hold (BondRoom; no rule: no limit), as MaxLimit, MaxLimitAdj
+            ' bond after what its booked trades in the bond hold (BondHeld; no rule: no limit), as MaxLimit, MaxLimitAdj
             ' and Threshold, LimitFlag telling whether a rule is set. A sale uses no limit: MaxLimit 0 with LimitFlag
             ' off, as the screens take a sale's (they then set its limit to its proceeds), and MaxLimitAdj and Threshold
             ' its own proceeds, which the save's limit check compares it with.
@@ -96,7 +96,7 @@ Namespace Services
                 Dim fundCode As String = Text(row("qFundCode"))
                 If IsDBNull(row("Proceed")) Then row("Proceed") = 0
                 Dim hasRule As Boolean, ruleMax As Double
-                Dim room As Double = If(sale, Math.Abs(Num(row("Proceed"))), BondRoom(fundCode, BndStock, hasRule, ruleMax))
+                Dim room As Double = If(sale, Math.Abs(Num(row("Proceed"))), AvailableLimit(fundCode, BndStock, BondHeld(fundCode, BndStock), hasRule, ruleMax))
                 row("NAV") = LatestNav(fundCode)
                 row("MaxLimit") = If(sale, 0, room)
                 row("MaxLimitAdj") = room
