@@ -1033,12 +1033,30 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({MainMdl.MYLanguage.Str_ConfirmCancelOrder & " - " & orderID, MainMdl.MYLanguage.Str_OrderCancelled}, Messages.ToArray())
     End Sub
     ' Loan > Aging Analysis: a tenor of 0 is refused; with a tenor of 7 days the ranges read 1 - 7 to
-    ' > 28, and each account's payment (installment and interest) is aged by the days it is past due on
-    ' the value date, or shown as current when not due yet. LNAGE961, picked from the approved loans
-    ' the look-up lists, is 68 days past due on 17/12/2026.
+    ' > 28, and each account's payment (installment and interest on the principal outstanding) is aged
+    ' by the days it is past due on the value date, or shown as current when not due yet, as the loan's
+    ' position stands on that date: on 20/10/2026 LNAGE961 has 355,000 outstanding. An installment of
+    ' LNAGE962 paid in Loan > Transaction on 17/12/2026 moves it on: picked from the approved loans the
+    ' look-up lists, it then has 63,000 outstanding, due from 10/12/2026.
     <Fact>
     Public Sub LoanPaymentsAreAgedByTenor()
         SignIn()
+        Dim repayment As New UcRLLoanTransaction
+        OpenTab(repayment, "Loan Transaction", Sub()
+                                                   Dim link As LinkLabel = UiDriver.AllControls(repayment).OfType(Of LinkLabel)().First(Function(l) l.Text = "Payment Installment")
+                                                   GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                                                   WhenShown(Of FormRLLoanHolding)(Sub(f)
+                                                                                       PickFromList(f, "cmbLoanAccCode", "LNAGE962")
+                                                                                       f.btnList.PerformClick()
+                                                                                       f.gvLoan.FocusedRowHandle = 0
+                                                                                       f.btnSelect.PerformClick()
+                                                                                   End Sub)
+                                                   repayment.btnHolding.PerformClick()
+                                                   repayment.dtpAccDate.EditValue = New Date(2026, 12, 17)
+                                                   repayment.calcPrincipalAmt.Value = 5000D
+                                                   repayment.calcInterestAmt.Value = 283.33D
+                                                   repayment.btnSave.PerformClick()
+                                               End Sub)
         Dim uc As New UcRLAgingAnalysis
         Dim afterZeroTenor As Object = "not generated"
         Dim captions As String() = Nothing
@@ -1052,7 +1070,7 @@ Public Class ScreensOfPiece6Tests
                                           captions = {uc.gccDaysR1.Caption, uc.gccDaysR2.Caption, uc.gccDaysR5.Caption}
                                           uc.btnGenerate.PerformClick()
                                           rows = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
-                                          PickFromList(uc, "cmbLoanAccCode", "LNAGE961")
+                                          PickFromList(uc, "cmbLoanAccCode", "LNAGE962")
                                           offered = CType(uc.cmbLoanAccCode.Properties.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("qLoanAccCode"))).ToList()
                                           uc.dtpValueDate.EditValue = New Date(2026, 12, 17)
                                           uc.btnGenerate.PerformClick()
@@ -1062,15 +1080,18 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({"1 - 7", "8 - 14", "> 28"}, captions)
         Dim late As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE961")
         Assert.Equal(10, CInt(late("DayPastDue")))
-        Assert.Equal(1800D, CDec(late("OSPmtInt")))
-        Assert.Equal(11800D, CDec(late("OvrDueRange2")))
+        Assert.Equal({365000D, 355000D}, {CDec(late("AuthorizedAmt")), CDec(late("UnitFaceValue"))})
+        Assert.Equal(1750.68D, CDec(late("OSPmtInt")))
+        Assert.Equal(11750.68D, CDec(late("OvrDueRange2")))
         Assert.Equal(0D, CDec(late("AmtNotDue")))
         Assert.Equal("Sunrise Development Sdn Bhd", CStr(late("BorrowerName")))
         Dim current As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE962")
         Assert.Equal(0, CInt(current("DayPastDue")))
-        Assert.Equal(5310D, CDec(current("AmtNotDue")))
+        Assert.Equal(5288.77D, CDec(current("AmtNotDue")))
         Assert.Equal(0D, CDec(current("OvrDueRange1")))
         Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LNAGE961", "LNAGE962"})
-        Assert.Equal(68, CInt(Assert.Single(picked)("DayPastDue")))
+        Dim repaid As DataRow = Assert.Single(picked)
+        Assert.Equal({63000D, 5258.9D}, {CDec(repaid("UnitFaceValue")), CDec(repaid("OvrDueRange1"))})
+        Assert.Equal(New Object() {New Date(2026, 12, 10), 7}, New Object() {CDate(repaid("NCD")), CInt(repaid("DayPastDue"))})
     End Sub
 End Class

@@ -8,8 +8,11 @@ Namespace Services
 
         Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As DataTable Implements IRadarLoanService.GenAgingAnalysis
             ' Each loan account's payment due on its next payment date (the installment and the interest on
-            ' the authorised amount since the last payment date) is current until that date, and after it is
+            ' the principal outstanding since the last payment date) is current until that date, and after it is
             ' aged by the days past due in ranges of the tenor's days: 1 - T, T+1 - 2T, 2T+1 - 3T, 3T+1 - 4T, over 4T.
+            ' A loan drawn down is aged as its booked events leave its position on the value date (principal
+            ' outstanding, last and next payment dates; the earliest due where it has more than one), one fully
+            ' repaid not at all; a loan not drawn down by then as its master sets it (authorised amount, dates).
             Dim days As Integer = CInt(Tenor)
             Dim result As New DataTable("AgingAnalysis")
             For Each name As String In {"qLoanAccCode", "qBorrowerCode", "BorrowerName", "qCurrencyCode"}
@@ -22,9 +25,15 @@ Namespace Services
             Next
             Dim amount As Func(Of DataRow, String, Decimal) = Function(r, c) If(IsDBNull(r(c)), 0D, CDec(ToType(r(c), GetType(Decimal))))
             For Each loan As DataRow In Filtered(Table("BoLonApplicationMstSdf").Clone(), "qLoanAccCode", LoanAccCode).Rows
-                If IsDBNull(loan("NextPymtDate")) OrElse IsDBNull(loan("LastPymtDate")) Then Continue For
-                Dim due As Date = CDate(ToType(loan("NextPymtDate"), GetType(Date))).Date
-                Dim interest As Decimal = Math.Round(amount(loan, "AuthorizedAmt") * (amount(loan, "IntRate") + amount(loan, "IntPlus")) * CDec((due - CDate(ToType(loan("LastPymtDate"), GetType(Date))).Date).TotalDays) / 365D, 2, MidpointRounding.AwayFromZero)
+                Dim positions As DataRow() = HoldingsOn(ValueDate, "qProductType", "LON", "qLoanAccCode", loan("qLoanAccCode"))
+                Dim held As DataRow = positions.Where(Function(p) Num(p("UnitFaceValue")) <> 0 AndAlso Not IsDBNull(p("NCD"))).OrderBy(Function(p) CDate(ToType(p("NCD"), GetType(Date)))).FirstOrDefault()
+                If positions.Length > 0 AndAlso held Is Nothing Then Continue For
+                Dim lastPaid As Object = If(held Is Nothing, loan("LastPymtDate"), held("LCD"))
+                Dim nextDue As Object = If(held Is Nothing, loan("NextPymtDate"), held("NCD"))
+                If IsDBNull(nextDue) OrElse IsDBNull(lastPaid) Then Continue For
+                Dim outstanding As Decimal = If(held Is Nothing, amount(loan, "AuthorizedAmt"), CDec(positions.Sum(Function(p) Num(p("UnitFaceValue")))))
+                Dim due As Date = CDate(ToType(nextDue, GetType(Date))).Date
+                Dim interest As Decimal = Math.Round(outstanding * (amount(loan, "IntRate") + amount(loan, "IntPlus")) * CDec((due - CDate(ToType(lastPaid, GetType(Date))).Date).TotalDays) / 365D, 2, MidpointRounding.AwayFromZero)
                 Dim pastDue As Integer = Math.Max(0, CInt((ValueDate.Date - due).TotalDays))
                 Dim row As DataRow = result.NewRow()
                 row("qLoanAccCode") = loan("qLoanAccCode")
@@ -32,7 +41,7 @@ Namespace Services
                 row("BorrowerName") = If(Find("BorrowerName", "BoLonBorrowerSdf", "qBorrowerCode", loan("qBorrowerCode")), "")
                 row("qCurrencyCode") = loan("qCurrencyCode")
                 row("AuthorizedAmt") = amount(loan, "AuthorizedAmt")
-                row("UnitFaceValue") = amount(loan, "AuthorizedAmt")
+                row("UnitFaceValue") = outstanding
                 row("NCD") = due
                 row("DayPastDue") = pastDue
                 row("OSPmtPrincipal") = amount(loan, "PymtAmt")
