@@ -219,26 +219,30 @@ Public Class ExportAndUploadScreensTests
 
     ' LOAN > Analysis > Projected Schedule, Project: the chart shows a bar a year for the account's
     ' year-end balance, principal paid and interest paid, each the sum of that year's payments; with no
-    ' account chosen the user is asked for one. The loan LOANAP97 shows its payment frequency (SA) and
-    ' payment structure (1) as Loan Approval's lists name them, and its schedule's payments are
-    ' half-yearly, as its terms. LNAGE961, picked from the approved loans the look-up lists, is repaid
-    ' monthly from 2026-09-10 to its maturity.
+    ' account chosen the user is asked for one. Each approved loan's schedule is worked out from its terms:
+    ' LOANAC01 (10,000 paid as its yearly principal from 2026-01-02, interest accrued from that day) is
+    ' repaid at once. The loan LOANAP97 shows its payment frequency (SA) and payment structure (1) as Loan
+    ' Approval's lists name them, and its schedule's payments are half-yearly, as its terms: 105,000
+    ' principal and the interest at 6% on the balance. LNAGE961, picked from the approved loans the
+    ' look-up lists, is repaid monthly from 2026-09-10 to its maturity.
     <Fact>
     Public Sub ProjectedScheduleChartsEachYearsSumsOfTheAccountsPayments()
         SignIn()
         Dim uc As New UcRLProjectedSchedule
         Dim bars As String() = Nothing, terms As String() = Nothing, payments As List(Of String) = Nothing
-        Dim offered As List(Of String) = Nothing, agedPayments As List(Of String) = Nothing
+        Dim offered As List(Of String) = Nothing, agedPayments As List(Of String) = Nothing, repaid As List(Of String) = Nothing
         Tab(uc, "Projected Schedule",
             Sub()
                 Press(uc, "btnProject")
                 Assert.Contains("Please Select Loan Account Code!", Messages)
-                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode").SetMyValue("LNPROJ01")
+                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode").SetMyValue("LOANAC01")
                 Press(uc, "btnProject")
-                Dim chart = Find(Of DevExpress.XtraCharts.ChartControl)(uc, "chartProjSchedule")
-                bars = Enumerable.Range(0, 3).SelectMany(Function(i) chart.Series(i).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Select(Function(p) i & ":" & p.Argument & "=" & p.Values(0))).ToArray()
+                Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcProjSchedule")
+                repaid = ListedIn(grid, "NPD").Select(Function(d) CDate(d).ToString("yyyy-MM-dd")).Concat(ListedIn(grid, "PrincipalPaid").Concat(ListedIn(grid, "IntPaid")).Select(Function(v) CDec(v).ToString("0.##"))).ToList()
                 Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode").SetMyValue("LOANAP97")
                 Press(uc, "btnProject")
+                Dim chart = Find(Of DevExpress.XtraCharts.ChartControl)(uc, "chartProjSchedule")
+                bars = Enumerable.Range(0, 3).SelectMany(Function(i) chart.Series(i).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Select(Function(p) i & ":" & p.Argument & "=" & CDec(p.Values(0)).ToString("0.##"))).ToArray()
                 terms = {"lblPymtFreqInfo", "lblIntCmpdFreqInfo", "lblPymtStructureInfo"}.Select(Function(n) Find(Of Control)(uc, n).Text).ToArray()
                 payments = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcProjSchedule"), "NPD").Select(Function(d) CDate(d).ToString("yyyy-MM-dd")).ToList()
                 PickFromList(uc, "cmbLoanAccCode", "LNAGE961")
@@ -246,7 +250,8 @@ Public Class ExportAndUploadScreensTests
                 Press(uc, "btnProject")
                 agedPayments = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcProjSchedule"), "NPD").Select(Function(d) CDate(d).ToString("yyyy-MM-dd")).ToList()
             End Sub)
-        Assert.Equal({"0:2027=700", "0:2028=0", "1:2027=300", "1:2028=700", "2:2027=27", "2:2028=10.5"}, bars)
+        Assert.Equal({"2026-01-02", "10000", "0"}, repaid)
+        Assert.Equal({"0:2027=210000", "0:2028=0", "1:2027=210000", "1:2028=210000", "2:2027=22050", "2:2028=9450"}, bars)
         Assert.Equal({"Semi Annually", "Semi Annually", "Fixed Principal"}, terms)
         Assert.Equal({"2027-06-01", "2027-12-01", "2028-06-01", "2028-12-01"}, payments)
         Assert.Contains("LNAGE961", offered)

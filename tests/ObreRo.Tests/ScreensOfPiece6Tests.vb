@@ -863,7 +863,10 @@ Public Class ScreensOfPiece6Tests
     ' approval dialog on it; saved with its terms filled in, the application is approved (gone from the
     ' pending list, listed in Edit Approval) and its loan master is stored for the loan's borrower and
     ' currency, which the other loan screens read; its Edit button opens the master's terms again, as
-    ' it opens the sample approved loan LOANAC01's, and LNAGE961's.
+    ' it opens the sample approved loan LOANAC01's, and LNAGE961's. Projected Schedule then works the
+    ' loan's schedule out from its terms as edited: monthly payments of 1,900 principal and interest from
+    ' 2026-10-22 (the first 412.50 interest at 5% on 99,000 and 1,487.50 principal) repay it by 2031-08-22,
+    ' the 59th, a month before its maturity.
     <Fact>
     Public Sub LoanApplicationIsApproved()
         SignIn()
@@ -909,6 +912,7 @@ Public Class ScreensOfPiece6Tests
                                                                              f.cmbLoanNature.SelectedIndex = 0
                                                                              f.cmbLoanCallable.SelectedIndex = 0
                                                                              f.dtpFirstPymtDate.EditValue = New Date(2026, 10, 22)
+                                                                             f.dtpIntAccrualDate.EditValue = New Date(2026, 9, 22)
                                                                              f.dtpNextPymtDate.EditValue = New Date(2026, 10, 22)
                                                                              f.dtpMaturityDate.EditValue = New Date(2031, 9, 22)
                                                                              f.calcIntRate.Value = 0.05D
@@ -957,6 +961,16 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({String.Format(MainMdl.MYLanguage.Str_LoanApproved, code), "Record Saved"}, Messages.ToArray())
         Assert.Equal(New Object() {"Conventional", "Syndication", "Term", "Working capital term loan", "Annually", "Annually", 10000D}, sampleShown)
         Assert.Equal(New Object() {"Bridging loan LNAGE961", "Monthly", 365000D, New Date(2026, 10, 10)}, agedShown)
+        Dim schedule As New UcRLProjectedSchedule
+        Dim projected As String() = Nothing
+        OpenTab(schedule, "Projected Schedule", Sub()
+                                                    schedule.cmbLoanAccCode.SetMyValue(code)
+                                                    schedule.btnProject.PerformClick()
+                                                    Dim column = Function(name As String) ListedIn(schedule.gcProjSchedule, name)
+                                                    projected = {CStr(column("NPD").Count), CDate(column("NPD").First()).ToString("yyyy-MM-dd"), CDec(column("PrincipalPaid").First()).ToString("0.##"), CDec(column("IntPaid").First()).ToString("0.##"),
+                                                                 CDate(column("NPD").Last()).ToString("yyyy-MM-dd"), CDec(column("EndBal").Last()).ToString("0.##")}
+                                                End Sub)
+        Assert.Equal({"59", "2026-10-22", "1487.5", "412.5", "2031-08-22", "0"}, projected)
     End Sub
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund

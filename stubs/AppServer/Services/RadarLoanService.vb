@@ -113,7 +113,16 @@ Namespace Services
         End Function
 
         Public Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date) As DataTable Implements IRadarLoanService.GetLoanProjSchedule
-            ' The account's stored payment schedule, its figures as numbers (the screen adds them up per year).
+            ' The account's payments worked out from its loan master's terms as Approval keeps them, whatever the
+            ' business date: the first on the first payment date, then one each payment period (D, W, M, Q, SA, A),
+            ' the last at maturity (with none, N, maturity's alone). A payment's interest is the opening balance at
+            ' the rate and its spread for a period (the yearly rate compounded at the compounding frequency where it
+            ' is another), for the days since the last payment (since the interest accrual date for the first) out
+            ' of the period's. It pays that interest and, as its structure says, no principal (None), the payment
+            ' amount (Fixed Principal) or what the payment amount leaves after the interest (Principal & Interest),
+            ' the rest at maturity; Approval keeps one payment amount and no principal schedule, so Scheduled
+            ' Principal is a plain stand-in paying the payment amount as Fixed Principal does. Nothing is kept for
+            ' expenses, penalty interest or capitalised interest (0). The year's last payment shows the year-end balance.
             Dim schedule As New DataTable("GetLoanProjSchedule")
             schedule.Columns.Add("qLoanAccCode", GetType(String))
             schedule.Columns.Add("RowNo", GetType(Integer))
@@ -122,7 +131,30 @@ Namespace Services
             For Each amount As String In {"OpenBal", "AccruedInt", "PrincipalPaid", "IntPaid", "ExpensePaid", "PenaltyIntPaid", "IntCapitalise", "EndBal", "YrEndBal"}
                 schedule.Columns.Add(amount, GetType(Decimal))
             Next
-            Return Filtered(schedule, "qLoanAccCode", LoanAccCode)
+            Dim perYear As Integer() = {365, 52, 12, 4, 2, 1}
+            For Each loan As DSProLonBo.BoLonApplicationMstSdfRow In Filtered(New DSProLonBo.BoLonApplicationMstSdfDataTable, "qLoanAccCode", LoanAccCode).Rows
+                Dim freq As Integer = GetFreqSelectedIndex(loan.PymtFreq), compounding As Integer = GetFreqSelectedIndex(loan.IntCmpdFreq)
+                Dim maturity As Date = loan.MaturityDate.Date
+                ' with no payment frequency the one payment is at maturity, for its days out of a year
+                Dim first As Date = If(freq < 0 OrElse freq > 5, maturity, loan.FirstPymtDate.Date)
+                If freq < 0 OrElse freq > 5 Then freq = 5
+                Dim rate As Decimal = loan.IntRate + loan.IntPlus
+                If compounding >= 0 AndAlso compounding <= 5 AndAlso compounding <> freq Then rate = CDec(Math.Pow(1 + rate / perYear(compounding), perYear(compounding) / perYear(freq)) - 1) * perYear(freq)
+                Dim due As Func(Of Integer, Date) = Function(n) If(freq < 2, first.AddDays(n * {1, 7}(freq)), first.AddMonths(n * 12 \ perYear(freq)))
+                Dim balance As Decimal = loan.AuthorizedAmt, since As Date = loan.IntAccrualDate.Date, k As Integer = 0
+                Do While balance > 0
+                    Dim npd As Date = If(due(k) < maturity, due(k), maturity)
+                    Dim interest As Decimal = Math.Round(Math.Max(0D, balance * rate * CDec((npd - since).TotalDays) / CDec((due(k) - due(k - 1)).TotalDays) / perYear(freq)), 2, MidpointRounding.AwayFromZero)
+                    Dim principal As Decimal = If(npd = maturity, balance, Math.Min(balance, Math.Max(0D, {0D, loan.PymtAmt, loan.PymtAmt - interest, loan.PymtAmt}(loan.PymtStructure))))
+                    Dim opening As Decimal = balance
+                    balance -= principal
+                    schedule.Rows.Add(loan.qLoanAccCode, k + 1, npd, CStr(npd.Year), opening, interest, principal, interest, 0D, 0D, 0D, balance,
+                                      If(If(due(k + 1) < maturity, due(k + 1), maturity).Year <> npd.Year, balance, 0D))
+                    since = npd
+                    k += 1
+                Loop
+            Next
+            Return schedule
         End Function
 
         Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
