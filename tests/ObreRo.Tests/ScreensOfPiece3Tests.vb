@@ -589,6 +589,8 @@ Public Class ScreensOfPiece3Tests
                           WizardButton(wizard, wizard.FinishText).PerformClick()
                       End Sub)
         Assert.Equal({"VetoPage", "VetoPage", "VetoPage", "PgVetoFund", "PgVetoStock", "CompletionWizardPage"}, trail.ToArray())
+        ' Finish closed the wizard itself (one left open is closed by RunModal, as Cancel); the veto below is stored once.
+        Assert.Equal(DialogResult.OK, f.DialogResult)
         Assert.Single(Messages, MYLanguage.Str_EditModeEmptyContent)
         Assert.Contains(MYLanguage.Str_VetoSavedSuccess, Messages)
         Assert.Equal({"FUND01", "FUND03"}, StoreRows("_VetoFund").Where(Function(r) Convert.ToString(r("VF_Veto")) = "TOBACCO").Select(Function(r) Convert.ToString(r("VF_FundCode"))).OrderBy(Function(c) c).ToArray())

@@ -190,8 +190,13 @@ Namespace DevExpress.XtraWizard
             MoveTo(Pages(SelectedPageIndex - 1), Direction.Backward)
         End Sub
 
+        ' Shown modally, the wizard's form closes (DialogResult OK) once FinishClick has run without
+        ' cancelling; shown otherwise, closing is left to the handler.
         Private Sub PerformFinish()
-            RaiseEvent FinishClick(Me, New CancelEventArgs())
+            Dim e As New CancelEventArgs()
+            RaiseEvent FinishClick(Me, e)
+            Dim form As Form = FindForm()
+            If Not e.Cancel AndAlso form IsNot Nothing AndAlso form.Modal Then form.DialogResult = DialogResult.OK
         End Sub
 
         Private Sub PerformCancel()
