@@ -962,46 +962,73 @@ Public Class ScreensOfPiece6Tests
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
     ' lines do not add up to the principal is refused, one that does is saved line by line under a
     ' new order number and the screen is cleared. DERIVATIVE > Linked Note Allocation's List > Edit
-    ' opens the order with its yield to bank (4.85%); the order's List > Cancel (last done 4.6) marks
-    ' its line cancelled and keeps its fund and amount.
+    ' opens a second order with its yield to bank (4.85%); dealt at 450,000.50 (105,882.47 units at
+    ' strike 4.25, rate 0.8) it is listed at that amount, its investment amount as paid (negative),
+    ' units, start and expiry dates and rate, and Edit reopens it with them. The first order's List >
+    ' Cancel (current market yield 4.6) marks its line cancelled and keeps its fund, amount and yield.
     <Fact>
     Public Sub LinkedNoteOrderIsSaved()
         SignIn()
         Dim remark As String = "LN order " & DateTime.Now.ToString("HHmmssfff")
+        Dim dealtRemark As String = remark & " dealt"
         Dim uc As New UcRDLNKOrder
         Dim stockCode As String = Nothing
         Dim orderAfterSave As String = Nothing
+        Dim enterOrder = Sub(fund As String, note As String)
+                             uc.cmbCP.SetMyValue("CPP5")
+                             uc.cmbSettCurr.SetMyValue("USD")
+                             stockCode = uc.txtStockCode.Text
+                             uc.txtTenor.Text = "120"
+                             uc.cmbExcelBasis.SelectedIndex = 1
+                             uc.cmbUnderlyingAsset.SetMyValue("GOLD")
+                             uc.calcStrikePrice.Value = 4.25D
+                             uc.calcPrincipalAmt.Value = 500000D
+                             uc.gvLNKOrder.FocusedRowHandle = 0
+                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccFundCode, fund)
+                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccOrderAmount, 500000.0)
+                             uc.mmRemakrs.Text = note
+                             uc.calcWSYield.Value = 0.0485D
+                         End Sub
         OpenTab(uc, "Linked Note Order", Sub()
-                                             uc.cmbCP.SetMyValue("CPP5")
-                                             uc.cmbSettCurr.SetMyValue("USD")
-                                             stockCode = uc.txtStockCode.Text
-                                             uc.txtTenor.Text = "120"
-                                             uc.cmbExcelBasis.SelectedIndex = 1
-                                             uc.cmbUnderlyingAsset.SetMyValue("GOLD")
+                                             enterOrder("FUND01", remark)
                                              uc.calcPrincipalAmt.Value = 400000D
-                                             uc.gvLNKOrder.FocusedRowHandle = 0
-                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccFundCode, "FUND01")
-                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccOrderAmount, 500000.0)
-                                             uc.mmRemakrs.Text = remark
-                                             uc.calcWSYield.Value = 0.0485D
                                              uc.btnSave.PerformClick()
                                              uc.calcPrincipalAmt.Value = 500000D
                                              uc.btnSave.PerformClick()
                                              orderAfterSave = uc.txtLnkOrderID.Text
+                                             enterOrder("FUND01", dealtRemark)
+                                             uc.btnSave.PerformClick()
                                          End Sub)
         Dim orderMessages As String() = Messages.ToArray()
-        Dim orderID As String = CStr(AppServer.Store.Table("FoLnkPositionTrn").Select("Remarks = '" & remark & "'")(0)("qLnkOrderID"))
-        Dim pickOrder = Sub(f As FormLNKFoTrnListing, button As String)
+        Dim orderOf = Function(note As String) CStr(AppServer.Store.Table("FoLnkPositionTrn").Select("Remarks = '" & note & "'")(0)("qLnkOrderID"))
+        Dim orderID As String = orderOf(remark), dealtID As String = orderOf(dealtRemark)
+        Dim pickOrder = Sub(f As FormLNKFoTrnListing, button As String, id As String)
                             Dim view = ViewOf(f, "gcDCIFoTrnList")
-                            view.FocusedRowHandle = ShownIn(view, "qLnkOrderID").IndexOf(orderID)
+                            view.FocusedRowHandle = ShownIn(view, "qLnkOrderID").IndexOf(id)
                             Press(f, button)
                         End Sub
         Dim allocation As New UCRDLNKDealEntry
         Dim ytBank As Decimal = 0
+        Dim shown = Function() New Object() {allocation.gvLNKDeal.GetRowCellValue(0, allocation.gccAmount), allocation.gvLNKDeal.GetRowCellValue(0, "SettleAmount"), allocation.gvLNKDeal.GetRowCellValue(0, "AltCurUFV"),
+                                             allocation.gvLNKDeal.GetRowCellValue(0, "ExchgRateSF"), allocation.dtpStartSettleDate.EditValue, allocation.dtpExpiryDate.EditValue}.Select(Function(v) Convert.ToString(v)).ToArray()
+        Dim dealtShown As String() = Nothing, listedShown As String() = Nothing, reopened As String() = Nothing
         OpenTab(allocation, "Linked Note Allocation", Sub()
-                                                          WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit"))
+                                                          WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit", dealtID))
                                                           Press(allocation, "btnList")
                                                           ytBank = Find(Of CalcEdit)(allocation, "calcYTBank").Value
+                                                          allocation.calcPrincipalAmt.Value = 450000.5D
+                                                          allocation.gvLNKDeal.FocusedRowHandle = 0
+                                                          allocation.gvLNKDeal.SetRowCellValue(0, allocation.gccAmount, 450000.5)
+                                                          dealtShown = shown()
+                                                          Press(allocation, "btnSave")
+                                                          WhenShown(Of FormLNKFoTrnListing)(Sub(f)
+                                                                                                Dim view = ViewOf(f, "gcDCIFoTrnList")
+                                                                                                Dim row As Integer = ShownIn(view, "qLnkOrderID").IndexOf(dealtID)
+                                                                                                listedShown = {"PrincipalAmt", "SettleAmount", "AltCurUFV", "ExchgRateSF", "ValueDate", "ExpiryDate"}.Select(Function(c) Convert.ToString(view.GetRowCellValue(row, c))).ToArray()
+                                                                                                pickOrder(f, "btnEdit", dealtID)
+                                                                                            End Sub)
+                                                          Press(allocation, "btnList")
+                                                          reopened = shown()
                                                       End Sub)
         Dim allocationMessages As String() = Messages.ToArray()
         Dim again As New UcRDLNKOrder
@@ -1012,7 +1039,7 @@ Public Class ScreensOfPiece6Tests
                                                                                                                                      Press(p, "BtnOk")
                                                                                                                                  End Sub)
                                                                                       Answers.Enqueue(DialogResult.Yes)
-                                                                                      pickOrder(f, "btnCancel")
+                                                                                      pickOrder(f, "btnCancel", orderID)
                                                                                   End Sub)
                                                 again.btnList.PerformClick()
                                             End Sub)
@@ -1026,10 +1053,14 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal("GOLD", CStr(line("UnderlyingAsset")))
         Assert.Equal("DLN", CStr(line("qDerType")))
         Assert.NotEqual("", CStr(line("qLnkOrderID")))
-        Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, orderMessages)
-        Assert.Empty(allocationMessages)
+        Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, orderMessages)
         Assert.Equal(0.0485D, ytBank)
+        Assert.Equal({"450000.5", "450000.5", "105882.47", "0.8"}, dealtShown.Take(4))
+        Assert.Equal({"450000.5", "-450000.5", "105882.47", "0.8"}.Concat(dealtShown.Skip(4)), listedShown)
+        Assert.Equal(dealtShown, reopened)
+        Assert.Equal({MainMdl.MYLanguage.Str_RecordSaved}, allocationMessages)
         Assert.Equal("C", CStr(line("Uploaded")))
+        Assert.Equal(0.046D, CDec(line("CurrentMktYield")))
         Assert.Equal({MainMdl.MYLanguage.Str_ConfirmCancelOrder & " - " & orderID, MainMdl.MYLanguage.Str_OrderCancelled}, Messages.ToArray())
     End Sub
     ' Loan > Aging Analysis: a tenor of 0 is refused; with a tenor of 7 days the ranges read 1 - 7 to

@@ -9,8 +9,9 @@ Namespace Services
         ''' The stored holding rows of the view that are of the group's funds, and the group's linked notes
         ''' (FoLnkPositionTrn, not cancelled) as pending rows (TTrade 1) valued from their deal as the view's
         ''' other pending rows are, at cost: at their principal (else the principal ordered), settlement amount
-        ''' (else the principal) at their rate, maturity and strike price, with no gain or loss. A maturity
-        ''' order (LM) is none: it is booked as it is saved (SaveLNKFoTrn), taking its holding off the view.
+        ''' (its size: a deal's is stored as the cash paid, negative; else the principal) at their rate, maturity
+        ''' and strike price, with no gain or loss. A maturity order (LM) is none: it is booked as it is saved
+        ''' (SaveLNKFoTrn), taking its holding off the view.
         ''' </summary>
         Public Function GetDEVMstFundView(ByVal FundGrpCode As String, ByVal BoBizDate As Date) As DsProDevFo.sp_GetDevMstFundViewDataTable Implements IRadarDerivativeService.GetDEVMstFundView
             Dim funds As HashSet(Of String) = GroupFunds(FundGrpCode)
@@ -18,7 +19,7 @@ Namespace Services
             Dim notes As New DsProDevFo.FoDevMstFundViewDataTable
             For Each order As DataRow In Table("FoLnkPositionTrn").Select().Where(Function(r) OfFunds(r, funds) AndAlso Not Same(Stored(r, "qTrnCode"), "LM"))
                 Dim principal As Double = If(Num(Stored(order, "PrincipalAmt")) <> 0, Num(Stored(order, "PrincipalAmt")), Num(Stored(order, "OrderPrincipalAmt")))
-                AddOrderRow(notes, "LNK", order, principal, If(Num(Stored(order, "SettleAmount")) <> 0, Num(Stored(order, "SettleAmount")), principal), Stored(order, "MaturityDate"), Num(Stored(order, "StrikePrice")))
+                AddOrderRow(notes, "LNK", order, principal, If(Num(Stored(order, "SettleAmount")) <> 0, Math.Abs(Num(Stored(order, "SettleAmount"))), principal), Stored(order, "MaturityDate"), Num(Stored(order, "StrikePrice")))
             Next
             For Each note As DataRow In notes.Rows
                 Dim row As DataRow = result.NewRow()

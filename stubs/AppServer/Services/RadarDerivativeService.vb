@@ -412,17 +412,24 @@ Namespace Services
         End Function
 
         Public Function SaveLNKFoTrn(ByVal qLnkTrnID As String, ByVal qLnkOrderID As String, ByVal qFundCode As String, ByVal qCurrencyCode As String, ByVal qFloatCurrency As String, ByVal qStockCode As String, ByVal DefaultDate As Date, ByVal DefaultDate2 As Date, ByVal DefaultDate3 As Date, ByVal MaturityDate As Date, ByVal DefaultDate4 As Date, ByVal Tenor As Integer, ByVal gccAmount As Double, ByVal PurchaseYTM As Double, ByVal calcYTBank As Decimal, ByVal ExpiryRate As Decimal, ByVal fRefPrice As Decimal, ByVal MaturityProfit As Double, ByVal gccWSProfit As Double, ByVal MaturityProfit2 As Double, ByVal gccRepresentative As String, ByVal qCPCode As String, ByVal mmRemarks As String, ByVal TrnStatus As String, ByVal nLast As Double, ByVal arg25 As String, ByVal gccInstructionID As String, ByVal TreasuryDealer As String, ByVal qCurrencyPair As String, ByVal SettCurr As String, ByVal calcParticipateRate As Decimal, ByVal UnderlyingAsset As String, ByVal DayCountBasis As Integer, ByVal ValCode As String, ByVal qDerType As String, ByVal TrnCode As String, ByVal calcLNPrice As Decimal, Optional ByVal arg37 As Double = 0, Optional ByVal arg38 As Double = 0, Optional ByVal MaturityProfit3 As Double = 0, Optional ByVal ConvertUnderlying As Boolean = False, Optional ByVal arg41 As Double = 0, Optional ByVal arg42 As Double = 0, Optional ByVal qMasterID As String = "") As Boolean Implements IRadarDerivativeService.SaveLNKFoTrn
-            ' One line of a linked note / DCI order: a new line is added, a line saved again (its id) replaced; a status sent
-            ' with no fund (the listing's cancel) changes the line's status alone. An order saved (O) holds, as the sample
-            ' orders do, its yield to bank as the order's (OrderWSYield), its amount and yield as its principal and yield, and
-            ' the underlying units, maturity interest and handling rate and fee sent where the deal entry sends its lines'
-            ' (none for an order), which Allocation and the listings read. A maturity (LM) dealt names the holding it matures
-            ' (qMasterID), whose maturity is booked on its trade date (LNKMaturity).
+            ' One line of a linked note / DCI order: a new line is added, a line saved again (its id) replaced; a status sent with
+            ' no fund (the listing's cancel) changes the line's status alone. A cancel (C) keeps the current market yield it asks
+            ' for (nLast). An order saved (O) holds, as the sample orders do, its yield to bank as the order's (OrderWSYield), its
+            ' amount and yield as its principal and yield, and the underlying units, maturity interest and handling rate and fee
+            ' sent where the deal entry sends its lines' (none for an order), which Allocation and the listings read. A line dealt
+            ' (F, no maturity) keeps what the deal entry sends for it, which Allocation reopens and the listing and fund view show:
+            ' its amount and yield as its principal and yield, its start settlement, expiry and settlement dates, its investment
+            ' amount as its settlement amount (as sent: the cash the fund pays, negative), its underlying units, exchange rate,
+            ' interest received and handling rate and fee. A maturity (LM) dealt names the holding it matures (qMasterID), whose
+            ' maturity is booked on its trade date (LNKMaturity).
+            If TrnStatus = "C" Then Upsert("FoLnkPositionTrn", 1, "qLnkTrnID", qLnkTrnID, "CurrentMktYield", nLast)
             If qFundCode = "" Then Return Upsert("FoLnkPositionTrn", 1, "qLnkTrnID", qLnkTrnID, "Uploaded", TrnStatus)
             Upsert("FoLnkPositionTrn", 1, "qLnkTrnID", qLnkTrnID, "qLnkOrderID", qLnkOrderID, "qFundCode", qFundCode, "BaseCurrency", qCurrencyCode, "AltCurrency", qFloatCurrency, "qStockCode", qStockCode, "TradeDate", DefaultDate, "MaturityDate", MaturityDate, "Tenor", Tenor,
                    "OrderPrincipalAmt", gccAmount, "OrderYield", PurchaseYTM, "WSYield", calcYTBank, "SpotPrice", ExpiryRate, "StrikePrice", fRefPrice, "WSProfit", gccWSProfit, "qRepresentativeID", gccRepresentative, "qCPCode", qCPCode, "Remarks", mmRemarks,
                    "Uploaded", TrnStatus, "qInstructionID", gccInstructionID, "TreasuryDealer", TreasuryDealer, "qCurrencyPair", qCurrencyPair, "SettCurrency", SettCurr, "fPriceMultiple", calcParticipateRate, "UnderlyingAsset", UnderlyingAsset, "ExcelBasis", DayCountBasis, "qDerType", qDerType, "qTrnCode", TrnCode, "LNPrice", calcLNPrice, "MaturityMasterID", qMasterID)
             If TrnStatus = "O" Then Upsert("FoLnkPositionTrn", 1, "qLnkTrnID", qLnkTrnID, "OrderWSYield", calcYTBank, "PrincipalAmt", gccAmount, "Yield", PurchaseYTM, "AltCurUFV", arg37, "MaturityProfit", MaturityProfit3, "HandlingRate", arg41, "HandlingFee", arg42)
+            If TrnStatus = "F" AndAlso TrnCode <> "LM" Then Upsert("FoLnkPositionTrn", 1, "qLnkTrnID", qLnkTrnID, "PrincipalAmt", gccAmount, "Yield", PurchaseYTM, "ValueDate", DefaultDate2, "ExpiryDate", DefaultDate3, "PayDate", DefaultDate4,
+                   "SettleAmount", MaturityProfit, "AltCurUFV", arg37, "ExchgRateSF", arg38, "MaturityProfit", MaturityProfit3, "HandlingRate", arg41, "HandlingFee", arg42)
             If TrnCode = "LM" Then LNKMaturity(qMasterID, DefaultDate, DefaultDate2, ExpiryRate, ConvertUnderlying)
             Return True
         End Function
