@@ -141,7 +141,7 @@ Namespace Services
                 schedule.Columns.Add(amount, GetType(Decimal))
             Next
             Dim perYear As Integer() = {365, 52, 12, 4, 2, 1}
-            For Each loan As DSProLonBo.BoLonApplicationMstSdfRow In Filtered(New DSProLonBo.BoLonApplicationMstSdfDataTable, "qLoanAccCode", LoanAccCode).Rows
+            For Each loan As DSProLonBo.BoLonApplicationMstSdfRow In GetLoanAppMstByAccCode(LoanAccCode).Rows
                 Dim freq As Integer = GetFreqSelectedIndex(loan.PymtFreq), compounding As Integer = GetFreqSelectedIndex(loan.IntCmpdFreq)
                 Dim maturity As Date = loan.MaturityDate.Date
                 ' with no payment frequency the one payment is at maturity, for its days out of a year
