@@ -866,7 +866,8 @@ Public Class ScreensOfPiece6Tests
     ' it opens the sample approved loan LOANAC01's, and LNAGE961's. Projected Schedule then works the
     ' loan's schedule out from its terms as edited: monthly payments of 1,900 principal and interest from
     ' 2026-10-22 (the first 412.50 interest at 5% on 99,000 and 1,487.50 principal) repay it by 2031-08-22,
-    ' the 59th, a month before its maturity.
+    ' the 59th, a month before its maturity. Approved from the grid's own click as the last one listed, it
+    ' leaves the list empty and no error box.
     <Fact>
     Public Sub LoanApplicationIsApproved()
         SignIn()
@@ -884,16 +885,16 @@ Public Class ScreensOfPiece6Tests
         Dim editedFreq As Integer = -1
         Dim cutOff As List(Of String) = Nothing
         Dim sampleShown As Object() = Nothing, agedShown As Object() = Nothing
-        ' the button cell of an application's row, clicked as the user clicks it
+        ' the button cell of an application's row, clicked as the user clicks it (the grid's own mouse click)
         Dim clickCell As Action(Of String, String) = Sub(caption, account)
-                                                 Dim rows As DataGridView = CType(GetType(DevExpress.XtraGrid.GridControl).GetField("Grid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(uc.gcLoanApp), DataGridView)
-                                                 Dim row As Integer = ListedIn(uc.gcLoanApp, "qLoanAccCode").IndexOf(account)
-                                                 uc.gvLoanApp.FocusedRowHandle = row
+                                                 Dim rows As DataGridView = uc.gcLoanApp.Controls.OfType(Of DataGridView)().First()
                                                  Dim column As Integer = rows.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso c.HeaderText = caption).Index
-                                                 GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New DataGridViewCellMouseEventArgs(column, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+                                                 Dim cell As System.Drawing.Rectangle = rows.GetCellDisplayRectangle(column, ListedIn(uc.gcLoanApp, "qLoanAccCode").IndexOf(account), False)
+                                                 GetType(DataGridView).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+                                                 Application.DoEvents()
                                              End Sub
         OpenTab(uc, "Loan Approval", Sub()
-                                         uc.dtpAppStartDate.EditValue = New Date(2026, 9, 1)
+                                         uc.dtpAppStartDate.EditValue = New Date(2026, 9, 21)
                                          uc.dtpAppEndDate.EditValue = New Date(2026, 9, 30)
                                          uc.btnList.PerformClick()
                                          ' A row's Approve button, with no width of its own, is as wide as its caption.

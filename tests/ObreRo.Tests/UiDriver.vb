@@ -317,6 +317,8 @@ Public Module UiDriver
         Dim cell As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is column)
         Dim e As New DataGridViewCellMouseEventArgs(cell.Index, rowHandle, x, table.Rows(rowHandle).Height \ 2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(table, {e})
+        ' the cell's button runs once the grid's click is done
+        Application.DoEvents()
     End Sub
 
     ''' <summary>The values of the field in the rows the view shows, in its order, as text.</summary>

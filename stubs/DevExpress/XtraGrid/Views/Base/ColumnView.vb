@@ -1402,9 +1402,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim pressed As DevExpress.XtraEditors.Controls.EditorButton = If(shown.Count = 0, button.Buttons(0), If(shown.Count = 1, shown(0).Key, shown.FirstOrDefault(Function(b) b.Value.Contains(e.X, e.Y)).Key))
                 If pressed Is Nothing Then Return
                 Dim bp As New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(pressed)
-                button.RaiseButtonPressed(button, bp)
-                button.RaiseButtonClick(button, bp)
-                button.RaiseClick(button, EventArgs.Empty)
+                ' raised once the grid's own click handling is done, as it still reads the clicked row,
+                ' which a handler that reloads or empties the grid takes away
+                GridControl.Grid.BeginInvoke(New Action(Sub()
+                                                            button.RaiseButtonPressed(button, bp)
+                                                            button.RaiseButtonClick(button, bp)
+                                                            button.RaiseClick(button, EventArgs.Empty)
+                                                        End Sub))
             End If
         End Sub
 
