@@ -1078,11 +1078,13 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({MainMdl.MYLanguage.Str_ConfirmCancelOrder & " - " & orderID, MainMdl.MYLanguage.Str_OrderCancelled}, Messages.ToArray())
     End Sub
     ' Loan > Aging Analysis: a tenor of 0 is refused; with a tenor of 7 days the ranges read 1 - 7 to
-    ' > 28, and each account's payment (installment and interest on the principal outstanding) is aged
-    ' by the days it is past due on the value date, or shown as current when not due yet, as the loan's
-    ' position stands on that date: on 20/10/2026 LNAGE961 has 355,000 outstanding. An installment of
-    ' LNAGE962 paid in Loan > Transaction on 17/12/2026 moves it on: picked from the approved loans the
-    ' look-up lists, it then has 63,000 outstanding, due from 10/12/2026.
+    ' > 28, and each installment of an account unpaid as the loan's position stands on the value date is
+    ' aged by its own days past due, with its Projected Schedule's principal and interest, or the next
+    ' shown as current when none is due yet: on 20/10/2026 LNAGE961 has 355,000 outstanding, 10,000 +
+    ' 1,775 due 10/10. An installment of LNAGE962 paid in Loan > Transaction on 17/12/2026 moves it on:
+    ' picked from the approved loans the look-up lists, it then has 63,000 outstanding, due from
+    ' 10/12/2026. On 16/12/2026, tenor 30, LNAGE961's installments of 10/10, 10/11 and 10/12 stand in
+    ' 61 - 90, 31 - 60 and 1 - 30; on 01/08/2026, before its drawdown, it is not listed.
     <Fact>
     Public Sub LoanPaymentsAreAgedByTenor()
         SignIn()
@@ -1106,6 +1108,7 @@ Public Class ScreensOfPiece6Tests
         Dim afterZeroTenor As Object = "not generated"
         Dim captions As String() = Nothing
         Dim rows As List(Of DataRow) = Nothing, offered As List(Of String) = Nothing, picked As List(Of DataRow) = Nothing
+        Dim several As List(Of DataRow) = Nothing, beforeDrawdown As List(Of DataRow) = Nothing
         OpenTab(uc, "Aging Analysis", Sub()
                                           uc.dtpValueDate.EditValue = New Date(2026, 10, 20)
                                           uc.txtTenor.Text = "0"
@@ -1120,23 +1123,35 @@ Public Class ScreensOfPiece6Tests
                                           uc.dtpValueDate.EditValue = New Date(2026, 12, 17)
                                           uc.btnGenerate.PerformClick()
                                           picked = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                          PickFromList(uc, "cmbLoanAccCode", "LNAGE961")
+                                          uc.txtTenor.Text = "30"
+                                          uc.dtpValueDate.EditValue = New Date(2026, 12, 16)
+                                          uc.btnGenerate.PerformClick()
+                                          several = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                          uc.dtpValueDate.EditValue = New Date(2026, 8, 1)
+                                          uc.btnGenerate.PerformClick()
+                                          beforeDrawdown = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
                                       End Sub)
         Assert.Null(afterZeroTenor)
         Assert.Equal({"1 - 7", "8 - 14", "> 28"}, captions)
         Dim late As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE961")
         Assert.Equal(10, CInt(late("DayPastDue")))
         Assert.Equal({365000D, 355000D}, {CDec(late("AuthorizedAmt")), CDec(late("UnitFaceValue"))})
-        Assert.Equal(1750.68D, CDec(late("OSPmtInt")))
-        Assert.Equal(11750.68D, CDec(late("OvrDueRange2")))
+        Assert.Equal(1775D, CDec(late("OSPmtInt")))
+        Assert.Equal(11775D, CDec(late("OvrDueRange2")))
         Assert.Equal(0D, CDec(late("AmtNotDue")))
         Assert.Equal("Sunrise Development Sdn Bhd", CStr(late("BorrowerName")))
         Dim current As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE962")
         Assert.Equal(0, CInt(current("DayPastDue")))
-        Assert.Equal(5288.77D, CDec(current("AmtNotDue")))
+        Assert.Equal(5283.33D, CDec(current("AmtNotDue")))
         Assert.Equal(0D, CDec(current("OvrDueRange1")))
         Assert.Subset(New HashSet(Of String)(offered), New HashSet(Of String) From {"LNAGE961", "LNAGE962"})
         Dim repaid As DataRow = Assert.Single(picked)
-        Assert.Equal({63000D, 5258.9D}, {CDec(repaid("UnitFaceValue")), CDec(repaid("OvrDueRange1"))})
+        Assert.Equal({63000D, 5262.5D}, {CDec(repaid("UnitFaceValue")), CDec(repaid("OvrDueRange1"))})
         Assert.Equal(New Object() {New Date(2026, 12, 10), 7}, New Object() {CDate(repaid("NCD")), CInt(repaid("DayPastDue"))})
+        Dim aged As DataRow = Assert.Single(several)
+        Assert.Equal(New Object() {New Date(2026, 10, 10), 67, 30000D, 5175D}, New Object() {CDate(aged("NCD")), CInt(aged("DayPastDue")), CDec(aged("OSPmtPrincipal")), CDec(aged("OSPmtInt"))})
+        Assert.Equal({11675D, 11725D, 11775D}, {CDec(aged("OvrDueRange1")), CDec(aged("OvrDueRange2")), CDec(aged("OvrDueRange3"))})
+        Assert.Empty(beforeDrawdown)
     End Sub
 End Class

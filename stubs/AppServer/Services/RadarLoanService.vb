@@ -7,12 +7,16 @@ Namespace Services
         Implements IRadarLoanService
 
         Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As DataTable Implements IRadarLoanService.GenAgingAnalysis
-            ' Each loan account's payment due on its next payment date (the installment and the interest on
-            ' the principal outstanding since the last payment date) is current until that date, and after it is
-            ' aged by the days past due in ranges of the tenor's days: 1 - T, T+1 - 2T, 2T+1 - 3T, 3T+1 - 4T, over 4T.
-            ' A loan drawn down is aged as its booked events leave its position on the value date (principal
-            ' outstanding, last and next payment dates; the earliest due where it has more than one), one fully
-            ' repaid not at all; a loan not drawn down by then as its master sets it (authorised amount, dates).
+            ' Each installment of a loan account that its Projected Schedule (GetLoanProjSchedule) has due before the
+            ' value date and not paid is aged, with that payment's principal and interest, by its own days past due
+            ' in ranges of the tenor's days: 1 - T, T+1 - 2T, 2T+1 - 3T, 3T+1 - 4T, over 4T; the loan's due date and
+            ' days past due are its oldest unpaid installment's, its O/S payment principal and interest their sums.
+            ' A loan with none past due shows its next installment as current. The installments paid are those on
+            ' or before the last payment date (LCD) and before the next (NCD) of the loan's position on the value
+            ' date as its booked events leave it (of several, the one due first), which gives its principal
+            ' outstanding; a loan with a position in the store but none with principal left on that date (fully
+            ' repaid, or drawn down later) is not listed; one never drawn down takes its master's authorised
+            ' amount and last and next payment dates.
             Dim days As Integer = CInt(Tenor)
             Dim result As New DataTable("AgingAnalysis")
             For Each name As String In {"qLoanAccCode", "qBorrowerCode", "BorrowerName", "qCurrencyCode"}
@@ -27,14 +31,16 @@ Namespace Services
             For Each loan As DataRow In Filtered(Table("BoLonApplicationMstSdf").Clone(), "qLoanAccCode", LoanAccCode).Rows
                 Dim positions As DataRow() = HoldingsOn(ValueDate, "qProductType", "LON", "qLoanAccCode", loan("qLoanAccCode"))
                 Dim held As DataRow = positions.Where(Function(p) Num(p("UnitFaceValue")) <> 0 AndAlso Not IsDBNull(p("NCD"))).OrderBy(Function(p) CDate(ToType(p("NCD"), GetType(Date)))).FirstOrDefault()
-                If positions.Length > 0 AndAlso held Is Nothing Then Continue For
+                If held Is Nothing AndAlso LatestHoldings("qProductType", "LON", "qLoanAccCode", loan("qLoanAccCode")).Length > 0 Then Continue For
                 Dim lastPaid As Object = If(held Is Nothing, loan("LastPymtDate"), held("LCD"))
                 Dim nextDue As Object = If(held Is Nothing, loan("NextPymtDate"), held("NCD"))
                 If IsDBNull(nextDue) OrElse IsDBNull(lastPaid) Then Continue For
                 Dim outstanding As Decimal = If(held Is Nothing, amount(loan, "AuthorizedAmt"), CDec(positions.Sum(Function(p) Num(p("UnitFaceValue")))))
-                Dim due As Date = CDate(ToType(nextDue, GetType(Date))).Date
-                Dim interest As Decimal = Math.Round(outstanding * (amount(loan, "IntRate") + amount(loan, "IntPlus")) * CDec((due - CDate(ToType(lastPaid, GetType(Date))).Date).TotalDays) / 365D, 2, MidpointRounding.AwayFromZero)
-                Dim pastDue As Integer = Math.Max(0, CInt((ValueDate.Date - due).TotalDays))
+                Dim paidTo As Date = CDate(ToType(lastPaid, GetType(Date))).Date, nextDate As Date = CDate(ToType(nextDue, GetType(Date))).Date
+                Dim unpaid As DataRow() = GetLoanProjSchedule(CStr(loan("qLoanAccCode")), ValueDate).Select().Where(Function(p) CDate(p("NPD")) > paidTo OrElse CDate(p("NPD")) >= nextDate).ToArray()
+                Dim aged As DataRow() = unpaid.Where(Function(p) CDate(p("NPD")) < ValueDate.Date).ToArray()
+                If aged.Length = 0 Then aged = unpaid.Take(1).ToArray()
+                If aged.Length = 0 Then Continue For
                 Dim row As DataRow = result.NewRow()
                 row("qLoanAccCode") = loan("qLoanAccCode")
                 row("qBorrowerCode") = loan("qBorrowerCode")
@@ -42,11 +48,15 @@ Namespace Services
                 row("qCurrencyCode") = loan("qCurrencyCode")
                 row("AuthorizedAmt") = amount(loan, "AuthorizedAmt")
                 row("UnitFaceValue") = outstanding
-                row("NCD") = due
-                row("DayPastDue") = pastDue
-                row("OSPmtPrincipal") = amount(loan, "PymtAmt")
-                row("OSPmtInt") = interest
-                row(If(pastDue = 0, "AmtNotDue", "OvrDueRange" & Math.Min(5, (pastDue - 1) \ days + 1))) = amount(loan, "PymtAmt") + interest
+                row("NCD") = aged(0)("NPD")
+                row("DayPastDue") = Math.Max(0, CInt((ValueDate.Date - CDate(aged(0)("NPD"))).TotalDays))
+                row("OSPmtPrincipal") = aged.Sum(Function(p) CDec(p("PrincipalPaid")))
+                row("OSPmtInt") = aged.Sum(Function(p) CDec(p("IntPaid")))
+                For Each payment As DataRow In aged
+                    Dim pastDue As Integer = Math.Max(0, CInt((ValueDate.Date - CDate(payment("NPD"))).TotalDays))
+                    Dim range As String = If(pastDue = 0, "AmtNotDue", "OvrDueRange" & Math.Min(5, (pastDue - 1) \ days + 1))
+                    row(range) = CDec(row(range)) + CDec(payment("PrincipalPaid")) + CDec(payment("IntPaid"))
+                Next
                 result.Rows.Add(row)
             Next
             Return result
