@@ -1079,9 +1079,9 @@ Public Class ScreensOfPiece6Tests
     End Sub
     ' Loan > Aging Analysis: a tenor of 0 is refused; with a tenor of 7 days the ranges read 1 - 7 to
     ' > 28, and each installment of an account unpaid as the loan's position stands on the value date is
-    ' aged by its own days past due, with its Projected Schedule's principal and interest, or the next
-    ' shown as current when none is due yet: on 20/10/2026 LNAGE961 has 355,000 outstanding, 10,000 +
-    ' 1,775 due 10/10. An installment of LNAGE962 paid in Loan > Transaction on 17/12/2026 moves it on:
+    ' aged by its own days past due, with its Projected Schedule's principal and interest, and the next
+    ' not yet due shown as current: on 20/10/2026 LNAGE961 has 355,000 outstanding, 10,000 + 1,775 due
+    ' 10/10 and 10,000 + 1,725 current. An installment of LNAGE962 paid in Loan > Transaction on 17/12/2026 moves it on:
     ' picked from the approved loans the look-up lists, it then has 63,000 outstanding, due from
     ' 10/12/2026. On 16/12/2026, tenor 30, LNAGE961's installments of 10/10, 10/11 and 10/12 stand in
     ' 61 - 90, 31 - 60 and 1 - 30; on 01/08/2026, before its drawdown, it is not listed.
@@ -1137,9 +1137,8 @@ Public Class ScreensOfPiece6Tests
         Dim late As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE961")
         Assert.Equal(10, CInt(late("DayPastDue")))
         Assert.Equal({365000D, 355000D}, {CDec(late("AuthorizedAmt")), CDec(late("UnitFaceValue"))})
-        Assert.Equal(1775D, CDec(late("OSPmtInt")))
-        Assert.Equal(11775D, CDec(late("OvrDueRange2")))
-        Assert.Equal(0D, CDec(late("AmtNotDue")))
+        Assert.Equal(3500D, CDec(late("OSPmtInt")))
+        Assert.Equal({11775D, 11725D}, {CDec(late("OvrDueRange2")), CDec(late("AmtNotDue"))})
         Assert.Equal("Sunrise Development Sdn Bhd", CStr(late("BorrowerName")))
         Dim current As DataRow = rows.Single(Function(r) CStr(r("qLoanAccCode")) = "LNAGE962")
         Assert.Equal(0, CInt(current("DayPastDue")))
@@ -1150,8 +1149,8 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({63000D, 5262.5D}, {CDec(repaid("UnitFaceValue")), CDec(repaid("OvrDueRange1"))})
         Assert.Equal(New Object() {New Date(2026, 12, 10), 7}, New Object() {CDate(repaid("NCD")), CInt(repaid("DayPastDue"))})
         Dim aged As DataRow = Assert.Single(several)
-        Assert.Equal(New Object() {New Date(2026, 10, 10), 67, 30000D, 5175D}, New Object() {CDate(aged("NCD")), CInt(aged("DayPastDue")), CDec(aged("OSPmtPrincipal")), CDec(aged("OSPmtInt"))})
-        Assert.Equal({11675D, 11725D, 11775D}, {CDec(aged("OvrDueRange1")), CDec(aged("OvrDueRange2")), CDec(aged("OvrDueRange3"))})
+        Assert.Equal(New Object() {New Date(2026, 10, 10), 67, 40000D, 6800D}, New Object() {CDate(aged("NCD")), CInt(aged("DayPastDue")), CDec(aged("OSPmtPrincipal")), CDec(aged("OSPmtInt"))})
+        Assert.Equal({11625D, 11675D, 11725D, 11775D}, {CDec(aged("AmtNotDue")), CDec(aged("OvrDueRange1")), CDec(aged("OvrDueRange2")), CDec(aged("OvrDueRange3"))})
         Assert.Empty(beforeDrawdown)
     End Sub
 End Class

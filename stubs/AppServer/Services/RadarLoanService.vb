@@ -9,9 +9,9 @@ Namespace Services
         Public Function GenAgingAnalysis(ByVal ValueDate As Date, ByVal Tenor As String, ByVal LoanAccCode As String) As DataTable Implements IRadarLoanService.GenAgingAnalysis
             ' Each installment of a loan account that its Projected Schedule (GetLoanProjSchedule) has due before the
             ' value date and not paid is aged, with that payment's principal and interest, by its own days past due
-            ' in ranges of the tenor's days: 1 - T, T+1 - 2T, 2T+1 - 3T, 3T+1 - 4T, over 4T; the loan's due date and
-            ' days past due are its oldest unpaid installment's, its O/S payment principal and interest their sums.
-            ' A loan with none past due shows its next installment as current. The installments paid are those on
+            ' in ranges of the tenor's days: 1 - T, T+1 - 2T, 2T+1 - 3T, 3T+1 - 4T, over 4T, and the next installment
+            ' not yet due is current; the loan's due date and days past due are its oldest unpaid installment's, its
+            ' O/S payment principal and interest the sums of the installments shown. The installments paid are those on
             ' or before the last payment date (LCD) and before the next (NCD) of the loan's position on the value
             ' date as its booked events leave it (of several, the one due first), which gives its principal
             ' outstanding; a loan with a position in the store but none with principal left on that date (fully
@@ -38,8 +38,7 @@ Namespace Services
                 Dim outstanding As Decimal = If(held Is Nothing, amount(loan, "AuthorizedAmt"), CDec(positions.Sum(Function(p) Num(p("UnitFaceValue")))))
                 Dim paidTo As Date = CDate(ToType(lastPaid, GetType(Date))).Date, nextDate As Date = CDate(ToType(nextDue, GetType(Date))).Date
                 Dim unpaid As DataRow() = GetLoanProjSchedule(CStr(loan("qLoanAccCode")), ValueDate).Select().Where(Function(p) CDate(p("NPD")) > paidTo OrElse CDate(p("NPD")) >= nextDate).ToArray()
-                Dim aged As DataRow() = unpaid.Where(Function(p) CDate(p("NPD")) < ValueDate.Date).ToArray()
-                If aged.Length = 0 Then aged = unpaid.Take(1).ToArray()
+                Dim aged As DataRow() = unpaid.Take(unpaid.Count(Function(p) CDate(p("NPD")) < ValueDate.Date) + 1).ToArray()
                 If aged.Length = 0 Then Continue For
                 Dim row As DataRow = result.NewRow()
                 row("qLoanAccCode") = loan("qLoanAccCode")
