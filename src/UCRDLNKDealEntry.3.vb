@@ -183,6 +183,7 @@ Partial Public Class UCRDLNKDealEntry
                                 dtFoLNKTrn.Columns.Add("UploadStatus", System.Type.GetType("System.String"))
                                 dtFoLNKTrn.Columns.Add("Veto", System.Type.GetType("System.Boolean"))
                                 dtFoLNKTrn.Columns.Add("VetoErr", System.Type.GetType("System.String"))
+                                dtFoLNKTrn.Columns.Add("IntReceived", System.Type.GetType("System.Double"))
 
                                 For iANdx As Integer = 0 To dtFoLNKTrn.Rows.Count - 1
                                     ' Only rows still open take their order principal as
@@ -255,15 +256,17 @@ Partial Public Class UCRDLNKDealEntry
                                 calcStrikePrice.Value = drOne.StrikePrice
                                 mmRemarks.Text = drOne.Remarks
                                 calcPrincipalAmt.Value = dTotalOrder
+                                calcLNPrice.Value = drOne.LNPrice
                                 txtTreasuryDealer.Text = drOne.TreasuryDealer
                                 calcIntAmount.Value = dIntAmt
                                 calcUnderlyingUnit.Value = dAltUFV
                                 HandleMaturityDate()
                                 CalcTenor()
-                                ' bSave is cleared before this recalculation. The pending branch
+                                ' bSave is cleared before these recalculations. The pending branch
                                 ' keeps its stored values with no recalculation.
                                 bSave = False
                                 Recalc("UNDERLYINGUNIT")
+                                Recalc("INTEREST")
 
                             ' Pending deals take their dates as stored instead of deriving them
                             ' from the trade date and tenor.

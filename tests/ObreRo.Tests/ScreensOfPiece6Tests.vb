@@ -976,9 +976,11 @@ Public Class ScreensOfPiece6Tests
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
     ' lines do not add up to the principal is refused, one that does is saved line by line under a
     ' new order number and the screen is cleared. DERIVATIVE > Linked Note Allocation's List > Edit
-    ' opens a second order with its yield to bank (4.85%); dealt at 450,000.50 (105,882.47 units at
-    ' strike 4.25, rate 0.8) it is listed at that amount, its investment amount as paid (negative),
-    ' units, start and expiry dates and rate, and Edit reopens it with them. The first order's List >
+    ' opens a second order, priced at 98%, with its yield to bank (4.85%), LN price and its line's
+    ' interest received (10,000); dealt at 450,000.50 (invested 441,000.49, 105,882.47 units at
+    ' strike 4.25, rate 0.8, interest 9,000.01) it is stored and listed at that amount, its investment
+    ' amount as paid (negative), units, start and expiry dates, rate, LN price and maturity interest,
+    ' and Edit reopens it with them. The first order's List >
     ' Cancel (current market yield 4.6) marks its line cancelled and keeps its fund, amount and yield.
     <Fact>
     Public Sub LinkedNoteOrderIsSaved()
@@ -1011,6 +1013,7 @@ Public Class ScreensOfPiece6Tests
                                              uc.btnSave.PerformClick()
                                              orderAfterSave = uc.txtLnkOrderID.Text
                                              enterOrder("FUND01", dealtRemark)
+                                             uc.calcLNPrice.Value = 0.98D
                                              uc.btnSave.PerformClick()
                                          End Sub)
         Dim orderMessages As String() = Messages.ToArray()
@@ -1024,12 +1027,14 @@ Public Class ScreensOfPiece6Tests
         Dim allocation As New UCRDLNKDealEntry
         Dim ytBank As Decimal = 0
         Dim shown = Function() New Object() {allocation.gvLNKDeal.GetRowCellValue(0, allocation.gccAmount), allocation.gvLNKDeal.GetRowCellValue(0, "SettleAmount"), allocation.gvLNKDeal.GetRowCellValue(0, "AltCurUFV"),
-                                             allocation.gvLNKDeal.GetRowCellValue(0, "ExchgRateSF"), allocation.dtpStartSettleDate.EditValue, allocation.dtpExpiryDate.EditValue}.Select(Function(v) Convert.ToString(v)).ToArray()
-        Dim dealtShown As String() = Nothing, listedShown As String() = Nothing, reopened As String() = Nothing
+                                             allocation.gvLNKDeal.GetRowCellValue(0, "ExchgRateSF"), allocation.dtpStartSettleDate.EditValue, allocation.dtpExpiryDate.EditValue,
+                                             allocation.calcLNPrice.Value, allocation.gvLNKDeal.GetRowCellValue(0, allocation.gccIntReceived)}.Select(Function(v) Convert.ToString(v)).ToArray()
+        Dim dealtShown As String() = Nothing, listedShown As String() = Nothing, reopened As String() = Nothing, loaded As String() = Nothing
         OpenTab(allocation, "Linked Note Allocation", Sub()
                                                           WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit", dealtID))
                                                           Press(allocation, "btnList")
                                                           ytBank = Find(Of CalcEdit)(allocation, "calcYTBank").Value
+                                                          loaded = shown().Skip(6).ToArray()
                                                           allocation.calcPrincipalAmt.Value = 450000.5D
                                                           allocation.gvLNKDeal.FocusedRowHandle = 0
                                                           allocation.gvLNKDeal.SetRowCellValue(0, allocation.gccAmount, 450000.5)
@@ -1038,7 +1043,7 @@ Public Class ScreensOfPiece6Tests
                                                           WhenShown(Of FormLNKFoTrnListing)(Sub(f)
                                                                                                 Dim view = ViewOf(f, "gcDCIFoTrnList")
                                                                                                 Dim row As Integer = ShownIn(view, "qLnkOrderID").IndexOf(dealtID)
-                                                                                                listedShown = {"PrincipalAmt", "SettleAmount", "AltCurUFV", "ExchgRateSF", "ValueDate", "ExpiryDate"}.Select(Function(c) Convert.ToString(view.GetRowCellValue(row, c))).ToArray()
+                                                                                                listedShown = {"PrincipalAmt", "SettleAmount", "AltCurUFV", "ExchgRateSF", "ValueDate", "ExpiryDate", "LNPrice", "MaturityProfit"}.Select(Function(c) Convert.ToString(view.GetRowCellValue(row, c))).ToArray()
                                                                                                 pickOrder(f, "btnEdit", dealtID)
                                                                                             End Sub)
                                                           Press(allocation, "btnList")
@@ -1069,8 +1074,10 @@ Public Class ScreensOfPiece6Tests
         Assert.NotEqual("", CStr(line("qLnkOrderID")))
         Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, orderMessages)
         Assert.Equal(0.0485D, ytBank)
-        Assert.Equal({"450000.5", "450000.5", "105882.47", "0.8"}, dealtShown.Take(4))
-        Assert.Equal({"450000.5", "-450000.5", "105882.47", "0.8"}.Concat(dealtShown.Skip(4)), listedShown)
+        Assert.Equal({"0.98", "10000"}, loaded)
+        Assert.Equal({"450000.5", "441000.49", "105882.47", "0.8"}, dealtShown.Take(4))
+        Assert.Equal({"0.98", "9000.01"}, dealtShown.Skip(6))
+        Assert.Equal({"450000.5", "-441000.49", "105882.47", "0.8"}.Concat(dealtShown.Skip(4)), listedShown)
         Assert.Equal(dealtShown, reopened)
         Assert.Equal({MainMdl.MYLanguage.Str_RecordSaved}, allocationMessages)
         Assert.Equal("C", CStr(line("Uploaded")))
