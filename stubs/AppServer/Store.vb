@@ -480,6 +480,7 @@ Public Module Store
         If stored Is Nothing OrElse IsDBNull(stored) Then Return False
         Try
             If TypeOf value Is String Then Return String.Equals(Text(stored).Trim(), CStr(value).Trim(), StringComparison.OrdinalIgnoreCase)
+            If TypeOf value Is Byte() Then Return CType(ToType(stored, GetType(Byte())), Byte()).SequenceEqual(CType(value, Byte()))
             Return Object.Equals(ToType(stored, value.GetType()), value)
         Catch ex As FormatException
             Return False

@@ -274,6 +274,20 @@ Public Class ScreensOfPiece3Tests
                                     Assert.Equal("MY", Convert.ToString(saved("qCountryID")))
                                     ' The logo chosen is kept (the store holds binary columns as base64 text).
                                     Assert.Equal(Convert.ToBase64String(IO.File.ReadAllBytes(logo)), Convert.ToString(saved("CompanyLogo")))
+                                    ' The sample company FDR opens in Edit with its fields, and an amendment is saved.
+                                    Dim nameShown As String = Nothing
+                                    grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qCompanyID").IndexOf("FDR")
+                                    WhenShown(Of FormCompanyWizard)(Sub(f)
+                                                                        Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
+                                                                        WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                        nameShown = Find(Of TextEdit)(f, "txtCompanyName").Text
+                                                                        Find(Of TextEdit)(f, "txtTelNo").Text = "03-21009999"
+                                                                        WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                        WizardButton(wizard, wizard.FinishText).PerformClick()
+                                                                    End Sub)
+                                    grid._ToolBar.Items("ToolStripButton3").PerformClick()
+                                    Assert.Equal("Fendaren Sample Asset Management", nameShown)
+                                    Assert.Equal("03-21009999", Convert.ToString(StoreRows("aaAAACompanySdf").Single(Function(r) Convert.ToString(r("qCompanyID")) = "FDR")("Tel")))
                                 End Sub)
         Finally
             IO.Directory.Delete(folder, True)

@@ -96,8 +96,22 @@ Public Class ScreensOfPiece9Tests
                             Press(entry, "BtnSave")
                         End Sub)
                     PressTool(Find(Of ObreRo.GridUC)(UCCouterParty, "GridUC1"), "ToolStripMain", "BtnNew1")
-                    listed = CType(Find(Of ObreRo.GridUC)(UCCouterParty, "GridUC1")._Grid.DataSource, DataTable)
+                    ' The sample counter party BRK01 duplicates under a new code, every field copied.
+                    Dim grid = Find(Of ObreRo.GridUC)(UCCouterParty, "GridUC1")
+                    grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "CounterPartyCode").IndexOf("BRK01")
+                    WhenShown(Of ObreRo.FormEInvoiceCounterPartyDuplicate)(
+                        Sub(dup)
+                            Find(Of TextEdit)(dup, "TxtDupNewCode").Text = "D" & code
+                            Find(Of TextEdit)(dup, "TxtDupNewName").Text = "Beta Securities Duplicate"
+                            Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(dup, "Wizard")
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            WizardButton(wizard, wizard.FinishText).PerformClick()
+                        End Sub)
+                    PressTool(grid, "ToolStripMain", "ToolStripButton1")
+                    listed = CType(grid._Grid.DataSource, DataTable)
                 End Sub)
+        Assert.Equal("Jalan Raja Chulan", FendarenServices.RadarPortFolioService.GetEInvoiceCPByCPCode("D" & code)(0).Address1)
+        Assert.Single(listed.Select("CounterPartyCode = 'D" & code & "'"))
         Assert.Equal(0, blockedMessages)
         Dim stored = FendarenServices.RadarPortFolioService.GetEInvoiceCPByCPCode(code)
         Assert.Equal(1, stored.Rows.Count)
@@ -417,12 +431,25 @@ Public Class ScreensOfPiece9Tests
                             surnameShown = Find(Of TextEdit)(principal, "TxtSurname").Text
                         End Sub)
                     PressTool(grid, "ToolStripMain", "ToolStripButton3")
+                    ' The sample principal P0001 opens too, and an amendment of it is saved (its capital boxes blank).
+                    grid._GridView.FocusedRowHandle = grid._GridView.GetRowHandle(listed.Rows.IndexOf(listed.Select("Principal = 'P0001'")(0)))
+                    WhenShown(Of ObreRo.FormFundPrincipal)(
+                        Sub(principal)
+                            Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(principal, "WizardControl1")
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            Find(Of TextEdit)(principal, "TxtMobile").Text = "012-7778888"
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            Answers.Enqueue(DialogResult.Yes)
+                            WizardButton(wizard, wizard.FinishText).PerformClick()
+                        End Sub)
+                    PressTool(grid, "ToolStripMain", "ToolStripButton3")
                 End Sub)
         Assert.Equal(AppServer.Store.Table("aaAAAAmlaPrincipalSdf").Rows.Count, listed.Rows.Count)
         Assert.Equal("Individual", CStr(listed.Select("Principal = 'P0901'")(0)("PrincipalType")))
-        Assert.Empty(Messages)
+        Assert.Equal({"Confirm Save Amla?", "Amla's Changes Saved."}, Messages.ToArray())
         Assert.Equal("P0901", principalShown)
         Assert.Equal("Wong", surnameShown)
+        Assert.Equal("012-7778888", FendarenServices.SDFTranService.GetAmlaPrincipalByPrincipal("P0001")(0).Mobile)
     End Sub
 
     <Fact>
