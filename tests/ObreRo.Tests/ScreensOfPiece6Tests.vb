@@ -1089,9 +1089,9 @@ Public Class ScreensOfPiece6Tests
     ' > 28, and each installment of an account unpaid as the loan's position stands on the value date is
     ' aged by its own days past due, with its Projected Schedule's principal and interest, and the next
     ' not yet due shown as current: on 20/10/2026 LNAGE961 has 355,000 outstanding, 10,000 + 1,775 due
-    ' 10/10 and 10,000 + 1,725 current. An installment of LNAGE962 paid in Loan > Transaction on 17/12/2026 moves it on:
-    ' picked from the approved loans the look-up lists, it then has 63,000 outstanding, due from
-    ' 10/12/2026. On 16/12/2026, tenor 30, LNAGE961's installments of 10/10, 10/11 and 10/12 stand in
+    ' 10/10 and 10,000 + 1,725 current. An installment of LNAGE962 paid in Loan > Transaction on
+    ' 17/12/2026 moves it on: picked from the approved loans the look-up lists, it then has 63,000
+    ' outstanding, due from 10/12/2026. On 16/12/2026, tenor 30, LNAGE961's installments of 10/10, 10/11 and 10/12 stand in
     ' 61 - 90, 31 - 60 and 1 - 30; on 01/08/2026, before its drawdown, it is not listed.
     <Fact>
     Public Sub LoanPaymentsAreAgedByTenor()

@@ -40,6 +40,7 @@ Namespace Services
                 Dim unpaid As DataRow() = GetLoanProjSchedule(CStr(loan("qLoanAccCode")), ValueDate).Select().Where(Function(p) CDate(p("NPD")) > paidTo OrElse CDate(p("NPD")) >= nextDate).ToArray()
                 Dim aged As DataRow() = unpaid.Take(unpaid.Count(Function(p) CDate(p("NPD")) < ValueDate.Date) + 1).ToArray()
                 If aged.Length = 0 Then Continue For
+                Dim pastDue As Func(Of DataRow, Integer) = Function(p) Math.Max(0, CInt((ValueDate.Date - CDate(p("NPD"))).TotalDays))
                 Dim row As DataRow = result.NewRow()
                 row("qLoanAccCode") = loan("qLoanAccCode")
                 row("qBorrowerCode") = loan("qBorrowerCode")
@@ -48,12 +49,11 @@ Namespace Services
                 row("AuthorizedAmt") = amount(loan, "AuthorizedAmt")
                 row("UnitFaceValue") = outstanding
                 row("NCD") = aged(0)("NPD")
-                row("DayPastDue") = Math.Max(0, CInt((ValueDate.Date - CDate(aged(0)("NPD"))).TotalDays))
+                row("DayPastDue") = pastDue(aged(0))
                 row("OSPmtPrincipal") = aged.Sum(Function(p) CDec(p("PrincipalPaid")))
                 row("OSPmtInt") = aged.Sum(Function(p) CDec(p("IntPaid")))
                 For Each payment As DataRow In aged
-                    Dim pastDue As Integer = Math.Max(0, CInt((ValueDate.Date - CDate(payment("NPD"))).TotalDays))
-                    Dim range As String = If(pastDue = 0, "AmtNotDue", "OvrDueRange" & Math.Min(5, (pastDue - 1) \ days + 1))
+                    Dim range As String = If(pastDue(payment) = 0, "AmtNotDue", "OvrDueRange" & Math.Min(5, (pastDue(payment) - 1) \ days + 1))
                     row(range) = CDec(row(range)) + CDec(payment("PrincipalPaid")) + CDec(payment("IntPaid"))
                 Next
                 result.Rows.Add(row)
