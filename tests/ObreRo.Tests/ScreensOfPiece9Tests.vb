@@ -420,6 +420,7 @@ Public Class ScreensOfPiece9Tests
         Dim listed As DataTable = Nothing
         Dim principalShown As String = Nothing
         Dim surnameShown As String = Nothing
+        Dim cancelled As DialogResult = DialogResult.None
         OpenTab(pcWizard, "Principal Wizard",
                 Sub()
                     Dim grid = Find(Of ObreRo.GridUC)(pcWizard, "GridUC1")
@@ -429,6 +430,11 @@ Public Class ScreensOfPiece9Tests
                         Sub(principal)
                             principalShown = Find(Of TextEdit)(principal, "TxtPrincipal").Text
                             surnameShown = Find(Of TextEdit)(principal, "TxtSurname").Text
+                            ' Cancel closes the wizard, the mobile typed in it not saved.
+                            Find(Of TextEdit)(principal, "TxtMobile").Text = "019-9999999"
+                            Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(principal, "WizardControl1")
+                            WizardButton(wizard, wizard.CancelText).PerformClick()
+                            cancelled = principal.DialogResult
                         End Sub)
                     PressTool(grid, "ToolStripMain", "ToolStripButton3")
                     ' The sample principal P0001 opens too, and an amendment of it is saved (its capital boxes blank).
@@ -449,6 +455,8 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal({"Confirm Save Amla?", "Amla's Changes Saved."}, Messages.ToArray())
         Assert.Equal("P0901", principalShown)
         Assert.Equal("Wong", surnameShown)
+        Assert.Equal(DialogResult.Cancel, cancelled)
+        Assert.Equal("012-3456789", FendarenServices.SDFTranService.GetAmlaPrincipalByPrincipal("P0901")(0).Mobile)
         Assert.Equal("012-7778888", FendarenServices.SDFTranService.GetAmlaPrincipalByPrincipal("P0001")(0).Mobile)
     End Sub
 

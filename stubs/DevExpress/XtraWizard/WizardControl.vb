@@ -199,8 +199,13 @@ Namespace DevExpress.XtraWizard
             If Not e.Cancel AndAlso form IsNot Nothing AndAlso form.Modal Then form.DialogResult = DialogResult.OK
         End Sub
 
+        ' Cancel likewise closes a modal form (DialogResult Cancel), with nothing saved, unless CancelClick sets
+        ' e.Cancel; with UseCancelButton the button is the form's CancelButton and closes it as such.
         Private Sub PerformCancel()
-            RaiseEvent CancelClick(Me, New CancelEventArgs())
+            Dim e As New CancelEventArgs()
+            RaiseEvent CancelClick(Me, e)
+            Dim form As Form = FindForm()
+            If Not e.Cancel AndAlso form IsNot Nothing AndAlso form.Modal Then form.DialogResult = DialogResult.Cancel
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
