@@ -976,9 +976,11 @@ Public Class ScreensOfPiece6Tests
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
     ' lines do not add up to the principal is refused, one that does is saved line by line under a
-    ' new order number and the screen is cleared. DERIVATIVE > Linked Note Allocation's List > Edit
-    ' opens a second order, priced at 98%, with its yield to bank (4.85%), LN price and its line's
-    ' interest received (10,000); dealt at 450,000.50 (invested 441,000.49, 105,882.47 units at
+    ' new order number and the screen is cleared; so is a DCI order (USD/MYR, base USD, yield to bank
+    ' 5%, 91 days, FUND01 100,000). DERIVATIVE > Linked Note Allocation's List > Edit of the DCI order,
+    ' then Clear, or List again, clears the screen with no error box. List > Edit opens a second
+    ' order, priced at 98%, with its yield to bank (4.85%), LN price and its line's interest
+    ' received (10,000); dealt at 450,000.50 (invested 441,000.49, 105,882.47 units at
     ' strike 4.25, rate 0.8, interest 9,000.01) it is stored and listed at that amount, its investment
     ' amount as paid (negative), units, start and expiry dates, rate, LN price and maturity interest,
     ' and Edit reopens it with them. The first order's List >
@@ -987,7 +989,7 @@ Public Class ScreensOfPiece6Tests
     Public Sub LinkedNoteOrderIsSaved()
         SignIn()
         Dim remark As String = "LN order " & DateTime.Now.ToString("HHmmssfff")
-        Dim dealtRemark As String = remark & " dealt"
+        Dim dealtRemark As String = remark & " dealt", dciRemark As String = remark & " DCI"
         Dim uc As New UcRDLNKOrder
         Dim stockCode As String = Nothing
         Dim orderAfterSave As String = Nothing
@@ -1016,10 +1018,21 @@ Public Class ScreensOfPiece6Tests
                                              enterOrder("FUND01", dealtRemark)
                                              uc.calcLNPrice.Value = 0.98D
                                              uc.btnSave.PerformClick()
+                                             uc.rdgLinkedType.SelectedIndex = 1
+                                             uc.cmbCurrencyPair.SetMyValue("USD/MYR")
+                                             uc.cmbBaseCurr.SetMyValue("USD")
+                                             uc.txtTenor.Text = "91"
+                                             uc.cmbExcelBasis.SelectedIndex = 1
+                                             uc.calcWSYield.Value = 0.05D
+                                             uc.calcPrincipalAmt.Value = 100000D
+                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccFundCode, "FUND01")
+                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccOrderAmount, 100000.0)
+                                             uc.mmRemakrs.Text = dciRemark
+                                             uc.btnSave.PerformClick()
                                          End Sub)
         Dim orderMessages As String() = Messages.ToArray()
         Dim orderOf = Function(note As String) CStr(AppServer.Store.Table("FoLnkPositionTrn").Select("Remarks = '" & note & "'")(0)("qLnkOrderID"))
-        Dim orderID As String = orderOf(remark), dealtID As String = orderOf(dealtRemark)
+        Dim orderID As String = orderOf(remark), dealtID As String = orderOf(dealtRemark), dciID As String = orderOf(dciRemark)
         Dim pickOrder = Sub(f As FormLNKFoTrnListing, button As String, id As String)
                             Dim view = ViewOf(f, "gcDCIFoTrnList")
                             view.FocusedRowHandle = ShownIn(view, "qLnkOrderID").IndexOf(id)
@@ -1030,8 +1043,14 @@ Public Class ScreensOfPiece6Tests
         Dim shown = Function() New Object() {allocation.gvLNKDeal.GetRowCellValue(0, allocation.gccAmount), allocation.gvLNKDeal.GetRowCellValue(0, "SettleAmount"), allocation.gvLNKDeal.GetRowCellValue(0, "AltCurUFV"),
                                              allocation.gvLNKDeal.GetRowCellValue(0, "ExchgRateSF"), allocation.dtpStartSettleDate.EditValue, allocation.dtpExpiryDate.EditValue,
                                              allocation.calcLNPrice.Value, allocation.gvLNKDeal.GetRowCellValue(0, allocation.gccIntReceived)}.Select(Function(v) Convert.ToString(v)).ToArray()
-        Dim dealtShown As String() = Nothing, listedShown As String() = Nothing, reopened As String() = Nothing, loaded As String() = Nothing
+        Dim dealtShown As String() = Nothing, listedShown As String() = Nothing, reopened As String() = Nothing, loaded As String() = Nothing, cleared As String() = Nothing
         OpenTab(allocation, "Linked Note Allocation", Sub()
+                                                          WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit", dciID))
+                                                          Press(allocation, "btnList")
+                                                          Press(allocation, "btnClear")
+                                                          cleared = {allocation.lblDealIDDesc.Text, CStr(allocation.gvLNKDeal.RowCount), Convert.ToString(allocation.gvLNKDeal.GetRowCellValue(0, allocation.gccFundCode))}
+                                                          WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit", dciID))
+                                                          Press(allocation, "btnList")
                                                           WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit", dealtID))
                                                           Press(allocation, "btnList")
                                                           ytBank = Find(Of CalcEdit)(allocation, "calcYTBank").Value
@@ -1073,7 +1092,8 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal("GOLD", CStr(line("UnderlyingAsset")))
         Assert.Equal("DLN", CStr(line("qDerType")))
         Assert.NotEqual("", CStr(line("qLnkOrderID")))
-        Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, orderMessages)
+        Assert.Equal({MainMdl.MYLanguage.Str_DciPrincipalAmtValidate, MainMdl.MYLanguage.Str_SuccessfullySaved_Order, MainMdl.MYLanguage.Str_SuccessfullySaved_Order, MainMdl.MYLanguage.Str_SuccessfullySaved_Order}, orderMessages)
+        Assert.Equal({"", "1", ""}, cleared)
         Assert.Equal(0.0485D, ytBank)
         Assert.Equal({"0.98", "10000"}, loaded)
         Assert.Equal({"450000.5", "441000.49", "105882.47", "0.8"}, dealtShown.Take(4))
