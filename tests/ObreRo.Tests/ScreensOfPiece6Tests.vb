@@ -1092,12 +1092,19 @@ Public Class ScreensOfPiece6Tests
     ' 10/10 and 10,000 + 1,725 current. An installment of LNAGE962 paid in Loan > Transaction on
     ' 17/12/2026 moves it on: picked from the approved loans the look-up lists, it then has 63,000
     ' outstanding, due from 10/12/2026. On 16/12/2026, tenor 30, LNAGE961's installments of 10/10, 10/11 and 10/12 stand in
-    ' 61 - 90, 31 - 60 and 1 - 30; on 01/08/2026, before its drawdown, it is not listed.
+    ' 61 - 90, 31 - 60 and 1 - 30; on 01/08/2026, before its drawdown, it is not listed. LOANAP97 (420,000
+    ' authorised, 105,000 half-yearly at 6%), drawn 200,000 for FUND02 in Loan > Transaction on 17/12/2026, is
+    ' aged on what was drawn, tenor 90: 105,000 + 6,000 current; on 01/07/2028, 200,000 in two installments.
     <Fact>
     Public Sub LoanPaymentsAreAgedByTenor()
         SignIn()
         Dim repayment As New UcRLLoanTransaction
         OpenTab(repayment, "Loan Transaction", Sub()
+                                                   repayment.cmbLoanAccCode.SetMyValue("LOANAP97")
+                                                   repayment.cmbFundCode.SetMyValue("FUND02")
+                                                   repayment.dtpTradeDate.EditValue = New Date(2026, 12, 17)
+                                                   repayment.calcPrincipalAmt.Value = 200000D
+                                                   repayment.btnSave.PerformClick()
                                                    Dim link As LinkLabel = UiDriver.AllControls(repayment).OfType(Of LinkLabel)().First(Function(l) l.Text = "Payment Installment")
                                                    GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
                                                    WhenShown(Of FormRLLoanHolding)(Sub(f)
@@ -1117,6 +1124,7 @@ Public Class ScreensOfPiece6Tests
         Dim captions As String() = Nothing
         Dim rows As List(Of DataRow) = Nothing, offered As List(Of String) = Nothing, picked As List(Of DataRow) = Nothing
         Dim several As List(Of DataRow) = Nothing, beforeDrawdown As List(Of DataRow) = Nothing
+        Dim drawnInPart As List(Of DataRow) = Nothing, drawnLater As List(Of DataRow) = Nothing
         OpenTab(uc, "Aging Analysis", Sub()
                                           uc.dtpValueDate.EditValue = New Date(2026, 10, 20)
                                           uc.txtTenor.Text = "0"
@@ -1139,6 +1147,14 @@ Public Class ScreensOfPiece6Tests
                                           uc.dtpValueDate.EditValue = New Date(2026, 8, 1)
                                           uc.btnGenerate.PerformClick()
                                           beforeDrawdown = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                          PickFromList(uc, "cmbLoanAccCode", "LOANAP97")
+                                          uc.txtTenor.Text = "90"
+                                          uc.dtpValueDate.EditValue = New Date(2026, 12, 17)
+                                          uc.btnGenerate.PerformClick()
+                                          drawnInPart = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                          uc.dtpValueDate.EditValue = New Date(2028, 7, 1)
+                                          uc.btnGenerate.PerformClick()
+                                          drawnLater = CType(uc.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
                                       End Sub)
         Assert.Null(afterZeroTenor)
         Assert.Equal({"1 - 7", "8 - 14", "> 28"}, captions)
@@ -1160,5 +1176,9 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(New Object() {New Date(2026, 10, 10), 67, 40000D, 6800D}, New Object() {CDate(aged("NCD")), CInt(aged("DayPastDue")), CDec(aged("OSPmtPrincipal")), CDec(aged("OSPmtInt"))})
         Assert.Equal({11625D, 11675D, 11725D, 11775D}, {CDec(aged("AmtNotDue")), CDec(aged("OvrDueRange1")), CDec(aged("OvrDueRange2")), CDec(aged("OvrDueRange3"))})
         Assert.Empty(beforeDrawdown)
+        Dim partly As DataRow = Assert.Single(drawnInPart)
+        Assert.Equal({420000D, 200000D, 105000D, 6000D, 111000D}, {"AuthorizedAmt", "UnitFaceValue", "OSPmtPrincipal", "OSPmtInt", "AmtNotDue"}.Select(Function(c) CDec(partly(c))))
+        Dim owed As DataRow = Assert.Single(drawnLater)
+        Assert.Equal({200000D, 8850D, 97850D, 111000D}, {"OSPmtPrincipal", "OSPmtInt", "OvrDueRange3", "OvrDueRange5"}.Select(Function(c) CDec(owed(c))))
     End Sub
 End Class

@@ -17,6 +17,9 @@ Namespace Services
             ' outstanding; a loan with a position in the store but none with principal left on that date (fully
             ' repaid, or drawn down later) is not listed; one never drawn down takes its master's authorised
             ' amount and last and next payment dates.
+            ' The schedule aged is worked out by those terms from the principal drawn by the value date (the loan's
+            ' drawdowns not reversed, in every fund), not its authorised amount, so the installments of a loan drawn
+            ' in part pay no more principal than was drawn and interest on it.
             Dim days As Integer = CInt(Tenor)
             Dim result As New DataTable("AgingAnalysis")
             For Each name As String In {"qLoanAccCode", "qBorrowerCode", "BorrowerName", "qCurrencyCode"}
@@ -37,7 +40,9 @@ Namespace Services
                 If IsDBNull(nextDue) OrElse IsDBNull(lastPaid) Then Continue For
                 Dim outstanding As Decimal = If(held Is Nothing, amount(loan, "AuthorizedAmt"), CDec(positions.Sum(Function(p) Num(p("UnitFaceValue")))))
                 Dim paidTo As Date = CDate(ToType(lastPaid, GetType(Date))).Date, nextDate As Date = CDate(ToType(nextDue, GetType(Date))).Date
-                Dim unpaid As DataRow() = GetLoanProjSchedule(CStr(loan("qLoanAccCode")), ValueDate).Select().Where(Function(p) CDate(p("NPD")) > paidTo OrElse CDate(p("NPD")) >= nextDate).ToArray()
+                Dim drawn As Decimal = If(held Is Nothing, amount(loan, "AuthorizedAmt"), CDec(FilteredBetween(Table("BoAAAPositionTrn").Clone(), "AccDate", Date.MinValue, ValueDate, "ContractNote", loan("qLoanAccCode"), "qTrnCode", "LD") _
+                    .Select().Where(Function(e) Not Reversed(e)).Sum(Function(e) Num(e("UnitFaceValue")))))
+                Dim unpaid As DataRow() = GetLoanProjSchedule(CStr(loan("qLoanAccCode")), ValueDate, drawn).Select().Where(Function(p) CDate(p("NPD")) > paidTo OrElse CDate(p("NPD")) >= nextDate).ToArray()
                 Dim aged As DataRow() = unpaid.Take(unpaid.Count(Function(p) CDate(p("NPD")) < ValueDate.Date) + 1).ToArray()
                 If aged.Length = 0 Then Continue For
                 Dim pastDue As Func(Of DataRow, Integer) = Function(p) Math.Max(0, CInt((ValueDate.Date - CDate(p("NPD"))).TotalDays))
@@ -131,6 +136,10 @@ Namespace Services
         End Function
 
         Public Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date) As DataTable Implements IRadarLoanService.GetLoanProjSchedule
+            Return GetLoanProjSchedule(LoanAccCode, BizDate, Nothing)
+        End Function
+
+        Private Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date, ByVal drawn As Decimal?) As DataTable
             ' The account's payments worked out from its loan master's terms as Approval keeps them, whatever the
             ' business date: the first on the first payment date, then one each payment period (D, W, M, Q, SA, A),
             ' the last at maturity (with none, N, maturity's alone). A payment's interest is the opening balance at
@@ -141,6 +150,7 @@ Namespace Services
             ' the rest at maturity; Approval keeps one payment amount and no principal schedule, so Scheduled
             ' Principal is a plain stand-in paying the payment amount as Fixed Principal does. Nothing is kept for
             ' expenses, penalty interest or capitalised interest (0). The year's last payment shows the year-end balance.
+            ' The first opening balance is the authorised amount, or the one given (Aging Analysis: the principal drawn).
             Dim schedule As New DataTable("GetLoanProjSchedule")
             schedule.Columns.Add("qLoanAccCode", GetType(String))
             schedule.Columns.Add("RowNo", GetType(Integer))
@@ -159,7 +169,7 @@ Namespace Services
                 Dim rate As Decimal = loan.IntRate + loan.IntPlus
                 If compounding >= 0 AndAlso compounding <= 5 AndAlso compounding <> freq Then rate = CDec(Math.Pow(1 + rate / perYear(compounding), perYear(compounding) / perYear(freq)) - 1) * perYear(freq)
                 Dim due As Func(Of Integer, Date) = Function(n) If(freq < 2, first.AddDays(n * {1, 7}(freq)), first.AddMonths(n * 12 \ perYear(freq)))
-                Dim balance As Decimal = loan.AuthorizedAmt, since As Date = loan.IntAccrualDate.Date, k As Integer = 0
+                Dim balance As Decimal = If(drawn, loan.AuthorizedAmt), since As Date = loan.IntAccrualDate.Date, k As Integer = 0
                 Do While balance > 0
                     Dim npd As Date = If(due(k) < maturity, due(k), maturity)
                     Dim interest As Decimal = Math.Round(Math.Max(0D, balance * rate * CDec((npd - since).TotalDays) / CDec((due(k) - due(k - 1)).TotalDays) / perYear(freq)), 2, MidpointRounding.AwayFromZero)
