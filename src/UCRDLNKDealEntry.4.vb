@@ -242,9 +242,9 @@ Partial Public Class UCRDLNKDealEntry
         For iCtr As Integer = 0 To gvLNKDeal.RowCount - 1
             dTotalOrder += gvLNKDeal.GetRowCellValue(iCtr, gccAmount)
         Next
-        ' The comparison is exact, with no tolerance, so allocations must add up to the principal
-        ' to the cent. This also leaves the running sum in dTotalOrder.
-        If dTotalOrder = calcPrincipalAmt.Value Then
+        ' Compared to the cent, so allocations must add up to the principal to the cent (a sum of
+        ' Doubles may miss it by a fraction). This also leaves the running sum in dTotalOrder.
+        If Math.Round(dTotalOrder, 2) = Math.Round(calcPrincipalAmt.Value, 2) Then
             CheckTotalOrder = True
         End If
     End Function

@@ -12,8 +12,8 @@ Partial Public Class UCRDLNKDealEntry
 
 
     Private Sub Recalc(ByVal v_sType As String)
-        ' No recalculation happens while bSave is True, so grid values are not changed during a
-        ' save. An unknown v_sType also changes nothing.
+        ' No recalculation happens while bSave is True, so grid values are not changed while a
+        ' save runs; a refused save clears it. An unknown v_sType also changes nothing.
         If bSave = True Then Exit Sub
 
         Select Case v_sType

@@ -64,12 +64,14 @@ Partial Public Class UCRDLNKDealEntry
             If rdgLinkedType.SelectedIndex = 1 Then
 
                 If Not dvpDCI.Validate Then
+                    bSave = False
                     Exit Sub
                 End If
 
             ElseIf rdgLinkedType.SelectedIndex = 0 Then
 
                 If Not dvpLNK.Validate Then
+                    bSave = False
                     Exit Sub
                 End If
 
@@ -83,6 +85,7 @@ Partial Public Class UCRDLNKDealEntry
             gcLNKDeal.DataSource = dtTemp.DefaultView.ToTable
             If Not ValidateEntry(sErrMsg) Then
                 MessageBox.Show(sErrMsg, MYLanguage.Hdr_Error, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                bSave = False
                 Exit Sub
             End If
 

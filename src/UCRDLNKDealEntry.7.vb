@@ -132,9 +132,10 @@ Partial Public Class UCRDLNKDealEntry
                 gvLNKDeal.SetFocusedRowCellValue(gccExchgRate, GetExchgRate(gvLNKDeal.GetFocusedRowCellValue(gccFundCode), IIf(bFO, dtpTradeDate.EditValue, dtpPlaceAccDate.EditValue)))
             End If
 
-            ' Skipped while bSave is set, so values being saved are not recomputed. The invested
-            ' amount is written first because profit, interest received and handling fee read it
-            ' back from the row. Example: amount 10000 at LN price 0.98 gives 9800.00.
+            ' Skipped while bSave is set (a save running; a refused one clears it), so values being
+            ' saved are not recomputed. The invested amount is written first because profit,
+            ' interest received and handling fee read it back from the row. Example: amount 10000 at
+            ' LN price 0.98 gives 9800.00.
             If (e.Column.FieldName = "Yield" Or e.Column.FieldName = "PrincipalAmt" Or e.Column.FieldName = "OrderYield" Or e.Column.FieldName = "OrderPrincipalAmt") And Not bSave Then
                 With gvLNKDeal
                     .SetFocusedRowCellValue(gccInvAmount, Math.Round(.GetFocusedRowCellValue(gccAmount) * calcLNPrice.Value, 2, MidpointRounding.AwayFromZero))

@@ -507,9 +507,9 @@ Partial Public Class UcRDLNKOrder
             dTotalOrder += gvLNKOrder.GetRowCellValue(i, gccOrderAmount)
         Next
 
-        ' This is exact Double equality. For example, rows of 100000 and 250000 must match a
-        ' principal of exactly 350000.
-        If dTotalOrder = calcPrincipalAmt.Value Then
+        ' Compared to the cent. For example, rows of 20000.20 and 10000.10 match a principal of
+        ' 30000.30, and rows one cent short of it do not.
+        If Math.Round(dTotalOrder, 2) = Math.Round(calcPrincipalAmt.Value, 2) Then
             status = True
         End If
 

@@ -975,10 +975,12 @@ Public Class ScreensOfPiece6Tests
     End Sub
     ' Derivative > Linked Note Order (Private Banking > Linked Note Order opens the same screen): the
     ' note's code is made of its settlement currency and the counterparty's code; an order whose fund
-    ' lines do not add up to the principal is refused, one that does is saved line by line under a
-    ' new order number and the screen is cleared; so is a DCI order (USD/MYR, base USD, yield to bank
-    ' 5%, 91 days, FUND01 100,000). DERIVATIVE > Linked Note Allocation's List > Edit of the DCI order,
-    ' then Clear, or List again, clears the screen with no error box. List > Edit opens a second
+    ' lines miss the principal by a cent is refused, one that does is saved line by line under a
+    ' new order number and the screen is cleared; so is a DCI order (USD/MYR, BNK01, base USD, yield to
+    ' bank 5%, 91 days, strike 4.25, FUND01 20,000.20 + FUND02 10,000.10 = 30,000.30). DERIVATIVE > Linked
+    ' Note Allocation's List > Edit of the DCI order, then Clear, or List again, clears the screen with
+    ' no error box; its Save at yield 0 is refused, and at 5% again deals it with each line's maturity
+    ' interest worked out again (249.32, 124.66). List > Edit opens a second
     ' order, priced at 98%, with its yield to bank (4.85%), LN price and its line's interest
     ' received (10,000); dealt at 450,000.50 (invested 441,000.49, 105,882.47 units at
     ' strike 4.25, rate 0.8, interest 9,000.01) it is stored and listed at that amount, its investment
@@ -1010,7 +1012,7 @@ Public Class ScreensOfPiece6Tests
                          End Sub
         OpenTab(uc, "Linked Note Order", Sub()
                                              enterOrder("FUND01", remark)
-                                             uc.calcPrincipalAmt.Value = 400000D
+                                             uc.calcPrincipalAmt.Value = 499999.99D
                                              uc.btnSave.PerformClick()
                                              uc.calcPrincipalAmt.Value = 500000D
                                              uc.btnSave.PerformClick()
@@ -1024,9 +1026,15 @@ Public Class ScreensOfPiece6Tests
                                              uc.txtTenor.Text = "91"
                                              uc.cmbExcelBasis.SelectedIndex = 1
                                              uc.calcWSYield.Value = 0.05D
-                                             uc.calcPrincipalAmt.Value = 100000D
+                                             uc.cmbCP.SetMyValue("BNK01")
+                                             uc.calcStrikePrice.Value = 4.25D
+                                             uc.calcPrincipalAmt.Value = 30000.3D
                                              uc.gvLNKOrder.SetRowCellValue(0, uc.gccFundCode, "FUND01")
-                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccOrderAmount, 100000.0)
+                                             uc.gvLNKOrder.SetRowCellValue(0, uc.gccOrderAmount, 20000.2)
+                                             GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(AllControls(uc.gcLNKOrder).OfType(Of DataGridView)().First(), {New KeyEventArgs(Keys.Enter)})
+                                             uc.gvLNKOrder.FocusedRowHandle = 1
+                                             uc.gvLNKOrder.SetRowCellValue(1, uc.gccFundCode, "FUND02")
+                                             uc.gvLNKOrder.SetRowCellValue(1, uc.gccOrderAmount, 10000.1)
                                              uc.mmRemakrs.Text = dciRemark
                                              uc.btnSave.PerformClick()
                                          End Sub)
@@ -1051,6 +1059,10 @@ Public Class ScreensOfPiece6Tests
                                                           cleared = {allocation.lblDealIDDesc.Text, CStr(allocation.gvLNKDeal.RowCount), Convert.ToString(allocation.gvLNKDeal.GetRowCellValue(0, allocation.gccFundCode))}
                                                           WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit", dciID))
                                                           Press(allocation, "btnList")
+                                                          allocation.calcYTBank.Value = 0D
+                                                          Press(allocation, "btnSave")
+                                                          allocation.calcYTBank.Value = 0.05D
+                                                          Press(allocation, "btnSave")
                                                           WhenShown(Of FormLNKFoTrnListing)(Sub(f) pickOrder(f, "btnEdit", dealtID))
                                                           Press(allocation, "btnList")
                                                           ytBank = Find(Of CalcEdit)(allocation, "calcYTBank").Value
@@ -1100,7 +1112,8 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({"0.98", "9000.01"}, dealtShown.Skip(6))
         Assert.Equal({"450000.5", "-441000.49", "105882.47", "0.8"}.Concat(dealtShown.Skip(4)), listedShown)
         Assert.Equal(dealtShown, reopened)
-        Assert.Equal({MainMdl.MYLanguage.Str_RecordSaved}, allocationMessages)
+        Assert.Equal({MainMdl.MYLanguage.Str_RecordSaved, MainMdl.MYLanguage.Str_RecordSaved}, allocationMessages)
+        Assert.Equal({249.32D, 124.66D}, AppServer.Store.Table("FoLnkPositionTrn").Select("Remarks = '" & dciRemark & "'").Select(Function(r) CDec(r("MaturityProfit"))))
         Assert.Equal("C", CStr(line("Uploaded")))
         Assert.Equal(0.046D, CDec(line("CurrentMktYield")))
         Assert.Equal({MainMdl.MYLanguage.Str_ConfirmCancelOrder & " - " & orderID, MainMdl.MYLanguage.Str_OrderCancelled}, Messages.ToArray())
