@@ -1115,6 +1115,9 @@ Public Class ScreensOfPiece6Tests
     ' 61 - 90, 31 - 60 and 1 - 30; on 01/08/2026, before its drawdown, it is not listed. LOANAP97 (420,000
     ' authorised, 105,000 half-yearly at 6%), drawn 200,000 for FUND02 in Loan > Transaction on 17/12/2026, is
     ' aged on what was drawn, tenor 90: 105,000 + 6,000 current; on 01/07/2028, 200,000 in two installments.
+    ' Then FUND01 draws 100,000 and the 01/06/2027 installment (105,000 + 9,000) is paid on FUND02's holding
+    ' alone: on 01/07/2028 the 195,000 outstanding is aged from that payment, 105,000 + 5,850 due 01/12/2027
+    ' and 90,000 + 2,700 due 01/06/2028; 6,000 capitalised on FUND01's holding on 01/08/2028 is aged too.
     <Fact>
     Public Sub LoanPaymentsAreAgedByTenor()
         SignIn()
@@ -1200,5 +1203,45 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({420000D, 200000D, 105000D, 6000D, 111000D}, {"AuthorizedAmt", "UnitFaceValue", "OSPmtPrincipal", "OSPmtInt", "AmtNotDue"}.Select(Function(c) CDec(partly(c))))
         Dim owed As DataRow = Assert.Single(drawnLater)
         Assert.Equal({200000D, 8850D, 97850D, 111000D}, {"OSPmtPrincipal", "OSPmtInt", "OvrDueRange3", "OvrDueRange5"}.Select(Function(c) CDec(owed(c))))
+        Dim more As New UcRLLoanTransaction
+        OpenTab(more, "Loan Transaction", Sub()
+                                              more.cmbLoanAccCode.SetMyValue("LOANAP97")
+                                              more.cmbFundCode.SetMyValue("FUND01")
+                                              more.dtpTradeDate.EditValue = New Date(2026, 12, 17)
+                                              more.calcPrincipalAmt.Value = 100000D
+                                              more.btnSave.PerformClick()
+                                              For Each booked In {("Payment Installment", "FUND02", New Date(2026, 12, 17), 105000D, 9000D), ("Interest Capitalise", "FUND01", New Date(2028, 8, 1), 6000D, 6000D)}
+                                                  Dim link As LinkLabel = UiDriver.AllControls(more).OfType(Of LinkLabel)().First(Function(l) l.Text = booked.Item1)
+                                                  GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                                                  WhenShown(Of FormRLLoanHolding)(Sub(f)
+                                                                                      PickFromList(f, "cmbLoanAccCode", "LOANAP97")
+                                                                                      f.btnList.PerformClick()
+                                                                                      f.gvLoan.FocusedRowHandle = ListedIn(f.gcLoan, "qFundCode").IndexOf(booked.Item2)
+                                                                                      f.btnSelect.PerformClick()
+                                                                                  End Sub)
+                                                  more.btnHolding.PerformClick()
+                                                  more.dtpTradeDate.EditValue = booked.Item3
+                                                  more.dtpAccDate.EditValue = booked.Item3
+                                                  more.calcPrincipalAmt.Value = booked.Item4
+                                                  more.calcInterestAmt.Value = booked.Item5
+                                                  more.btnSave.PerformClick()
+                                              Next
+                                          End Sub)
+        Dim again As New UcRLAgingAnalysis
+        Dim paidOnOne As List(Of DataRow) = Nothing, capitalised As List(Of DataRow) = Nothing
+        OpenTab(again, "Aging Analysis", Sub()
+                                             PickFromList(again, "cmbLoanAccCode", "LOANAP97")
+                                             again.txtTenor.Text = "90"
+                                             again.dtpValueDate.EditValue = New Date(2028, 7, 1)
+                                             again.btnGenerate.PerformClick()
+                                             paidOnOne = CType(again.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                             again.dtpValueDate.EditValue = New Date(2028, 12, 2)
+                                             again.btnGenerate.PerformClick()
+                                             capitalised = CType(again.gcAgingAnalysis.DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                                         End Sub)
+        Dim onOne As DataRow = Assert.Single(paidOnOne)
+        Assert.Equal({195000D, 195000D, 8550D, 92700D, 110850D}, {"UnitFaceValue", "OSPmtPrincipal", "OSPmtInt", "OvrDueRange1", "OvrDueRange3"}.Select(Function(c) CDec(onOne(c))))
+        Dim grown As DataRow = Assert.Single(capitalised)
+        Assert.Equal({201000D, 201000D}, {"UnitFaceValue", "OSPmtPrincipal"}.Select(Function(c) CDec(grown(c))))
     End Sub
 End Class

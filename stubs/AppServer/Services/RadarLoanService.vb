@@ -13,13 +13,13 @@ Namespace Services
             ' not yet due is current; the loan's due date and days past due are its oldest unpaid installment's, its
             ' O/S payment principal and interest the sums of the installments shown. The installments paid are those on
             ' or before the last payment date (LCD) and before the next (NCD) of the loan's position on the value
-            ' date as its booked events leave it (of several, the one due first), which gives its principal
-            ' outstanding; a loan with a position in the store but none with principal left on that date (fully
-            ' repaid, or drawn down later) is not listed; one never drawn down takes its master's authorised
-            ' amount and last and next payment dates.
-            ' The schedule aged is worked out by those terms from the principal drawn by the value date (the loan's
-            ' drawdowns not reversed, in every fund), not its authorised amount, so the installments of a loan drawn
-            ' in part pay no more principal than was drawn and interest on it.
+            ' date as its booked events leave it (of several, the one paid last); a loan with a position in the
+            ' store but none with principal left on that date (fully repaid, or drawn down later) is not listed;
+            ' one never drawn down takes its master's authorised amount and last and next payment dates.
+            ' The installments aged are worked out by those terms from the principal outstanding after the last
+            ' payment (its positions' face value on the value date in every fund: drawdowns and interest capitalised
+            ' less what was repaid), not its authorised amount, so they pay no more principal than is outstanding
+            ' and interest on that balance.
             Dim days As Integer = CInt(Tenor)
             Dim result As New DataTable("AgingAnalysis")
             For Each name As String In {"qLoanAccCode", "qBorrowerCode", "BorrowerName", "qCurrencyCode"}
@@ -33,16 +33,14 @@ Namespace Services
             Dim amount As Func(Of DataRow, String, Decimal) = Function(r, c) If(IsDBNull(r(c)), 0D, CDec(ToType(r(c), GetType(Decimal))))
             For Each loan As DataRow In Filtered(Table("BoLonApplicationMstSdf").Clone(), "qLoanAccCode", LoanAccCode).Rows
                 Dim positions As DataRow() = HoldingsOn(ValueDate, "qProductType", "LON", "qLoanAccCode", loan("qLoanAccCode"))
-                Dim held As DataRow = positions.Where(Function(p) Num(p("UnitFaceValue")) <> 0 AndAlso Not IsDBNull(p("NCD"))).OrderBy(Function(p) CDate(ToType(p("NCD"), GetType(Date)))).FirstOrDefault()
+                Dim held As DataRow = positions.Where(Function(p) Num(p("UnitFaceValue")) <> 0 AndAlso Not IsDBNull(p("NCD")) AndAlso Not IsDBNull(p("LCD"))).OrderBy(Function(p) CDate(ToType(p("LCD"), GetType(Date)))).LastOrDefault()
                 If held Is Nothing AndAlso LatestHoldings("qProductType", "LON", "qLoanAccCode", loan("qLoanAccCode")).Length > 0 Then Continue For
                 Dim lastPaid As Object = If(held Is Nothing, loan("LastPymtDate"), held("LCD"))
                 Dim nextDue As Object = If(held Is Nothing, loan("NextPymtDate"), held("NCD"))
                 If IsDBNull(nextDue) OrElse IsDBNull(lastPaid) Then Continue For
                 Dim outstanding As Decimal = If(held Is Nothing, amount(loan, "AuthorizedAmt"), CDec(positions.Sum(Function(p) Num(p("UnitFaceValue")))))
                 Dim paidTo As Date = CDate(ToType(lastPaid, GetType(Date))).Date, nextDate As Date = CDate(ToType(nextDue, GetType(Date))).Date
-                Dim drawn As Decimal = If(held Is Nothing, amount(loan, "AuthorizedAmt"), CDec(FilteredBetween(Table("BoAAAPositionTrn").Clone(), "AccDate", Date.MinValue, ValueDate, "ContractNote", loan("qLoanAccCode"), "qTrnCode", "LD") _
-                    .Select().Where(Function(e) Not Reversed(e)).Sum(Function(e) Num(e("UnitFaceValue")))))
-                Dim unpaid As DataRow() = GetLoanProjSchedule(CStr(loan("qLoanAccCode")), ValueDate, drawn).Select().Where(Function(p) CDate(p("NPD")) > paidTo OrElse CDate(p("NPD")) >= nextDate).ToArray()
+                Dim unpaid As DataRow() = GetLoanProjSchedule(CStr(loan("qLoanAccCode")), ValueDate, outstanding, Function(npd) npd <= paidTo AndAlso npd < nextDate).Select()
                 Dim aged As DataRow() = unpaid.Take(unpaid.Count(Function(p) CDate(p("NPD")) < ValueDate.Date) + 1).ToArray()
                 If aged.Length = 0 Then Continue For
                 Dim pastDue As Func(Of DataRow, Integer) = Function(p) Math.Max(0, CInt((ValueDate.Date - CDate(p("NPD"))).TotalDays))
@@ -136,10 +134,10 @@ Namespace Services
         End Function
 
         Public Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date) As DataTable Implements IRadarLoanService.GetLoanProjSchedule
-            Return GetLoanProjSchedule(LoanAccCode, BizDate, Nothing)
+            Return GetLoanProjSchedule(LoanAccCode, BizDate, Nothing, Nothing)
         End Function
 
-        Private Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date, ByVal drawn As Decimal?) As DataTable
+        Private Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date, ByVal outstanding As Decimal?, ByVal paid As Func(Of Date, Boolean)) As DataTable
             ' The account's payments worked out from its loan master's terms as Approval keeps them, whatever the
             ' business date: the first on the first payment date, then one each payment period (D, W, M, Q, SA, A),
             ' the last at maturity (with none, N, maturity's alone). A payment's interest is the opening balance at
@@ -150,7 +148,8 @@ Namespace Services
             ' the rest at maturity; Approval keeps one payment amount and no principal schedule, so Scheduled
             ' Principal is a plain stand-in paying the payment amount as Fixed Principal does. Nothing is kept for
             ' expenses, penalty interest or capitalised interest (0). The year's last payment shows the year-end balance.
-            ' The first opening balance is the authorised amount, or the one given (Aging Analysis: the principal drawn).
+            ' The first opening balance is the authorised amount; Aging Analysis gives the principal outstanding after
+            ' the payments it says are paid, which are left out.
             Dim schedule As New DataTable("GetLoanProjSchedule")
             schedule.Columns.Add("qLoanAccCode", GetType(String))
             schedule.Columns.Add("RowNo", GetType(Integer))
@@ -169,9 +168,15 @@ Namespace Services
                 Dim rate As Decimal = loan.IntRate + loan.IntPlus
                 If compounding >= 0 AndAlso compounding <= 5 AndAlso compounding <> freq Then rate = CDec(Math.Pow(1 + rate / perYear(compounding), perYear(compounding) / perYear(freq)) - 1) * perYear(freq)
                 Dim due As Func(Of Integer, Date) = Function(n) If(freq < 2, first.AddDays(n * {1, 7}(freq)), first.AddMonths(n * 12 \ perYear(freq)))
-                Dim balance As Decimal = If(drawn, loan.AuthorizedAmt), since As Date = loan.IntAccrualDate.Date, k As Integer = 0
+                Dim balance As Decimal = If(outstanding, loan.AuthorizedAmt), since As Date = loan.IntAccrualDate.Date, k As Integer = 0
                 Do While balance > 0
                     Dim npd As Date = If(due(k) < maturity, due(k), maturity)
+                    If paid IsNot Nothing AndAlso paid(npd) Then
+                        If npd = maturity Then Exit Do
+                        since = npd
+                        k += 1
+                        Continue Do
+                    End If
                     Dim interest As Decimal = Math.Round(Math.Max(0D, balance * rate * CDec((npd - since).TotalDays) / CDec((due(k) - due(k - 1)).TotalDays) / perYear(freq)), 2, MidpointRounding.AwayFromZero)
                     Dim principal As Decimal = If(npd = maturity, balance, Math.Min(balance, Math.Max(0D, {0D, loan.PymtAmt, loan.PymtAmt - interest, loan.PymtAmt}(loan.PymtStructure))))
                     Dim opening As Decimal = balance
