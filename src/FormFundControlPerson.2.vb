@@ -12,8 +12,8 @@ Partial Public Class FormFundControlPerson
     Dim m_Principal As String = ""
     Dim m_ControlPerson As String = ""
     ''' <summary>
-    ''' This only stores the code. Nothing in this class reads it back, so setting it does not
-    ''' refresh the form by itself.
+    ''' This only stores the code, which Load shows in the locked fund picker and new tax rows take,
+    ''' so it is set before the form is shown; setting it does not refresh the form by itself.
     ''' </summary>
     Public Sub SetFundCode(ByVal v_sFundCode As String)
         m_Code = v_sFundCode

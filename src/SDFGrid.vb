@@ -283,6 +283,7 @@ Public Class SDFGrid
 
                     Dim ss As String
                     ss = BandedGridView1.GetRowCellDisplayText(BandedGridView1.FocusedRowHandle, "qFundCode")
+                    frm.SetFundCode(ss)
                     ss = BandedGridView1.GetRowCellDisplayText(BandedGridView1.FocusedRowHandle, "Principal")
                     ss = BandedGridView1.GetRowCellDisplayText(BandedGridView1.FocusedRowHandle, "ControlPerson")
 

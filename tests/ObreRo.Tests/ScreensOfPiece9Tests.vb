@@ -460,6 +460,52 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal("012-7778888", FendarenServices.SDFTranService.GetAmlaPrincipalByPrincipal("P0001")(0).Mobile)
     End Sub
 
+    ' PORTFOLIO > Wizards > General SDF Wizard > Fund Control Person: Edit opens P0001's control person CP0001
+    ' with no box; Cancel stores nothing; a mobile changed and saved with Finish (its address and tag under its
+    ' fund FUND03) shows on reopening; New sends the user to the Fund Wizard.
+    <Fact>
+    Public Sub FundControlPersonWizardEditsTheControlPersonUnderItsFund()
+        SignIn()
+        Dim oUC As New ObreRo.UC_SDF
+        Dim cancelled As DialogResult = DialogResult.None
+        Dim mobileAfterCancel As String = Nothing, mobileAfterFinish As String = Nothing
+        OpenTab(oUC, "General SDF Wizard",
+                Sub()
+                    Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
+                    DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund Control Person"))
+                    Dim wizard As ObreRo.SDFGrid = AllControls(oUC).OfType(Of ObreRo.SDFGrid).Single()
+                    wizard.BandedGridView1.FocusedRowHandle = ListedIn(wizard.GridMain, "ControlPerson").IndexOf("CP0001")
+                    WhenShown(Of ObreRo.FormFundControlPerson)(
+                        Sub(person)
+                            Find(Of TextEdit)(person, "TxtMobile").Text = "019-9999999"
+                            Dim wz = Find(Of DevExpress.XtraWizard.WizardControl)(person, "WizardControl1")
+                            WizardButton(wz, wz.CancelText).PerformClick()
+                            cancelled = person.DialogResult
+                        End Sub)
+                    wizard.BtnEdit.PerformClick()
+                    WhenShown(Of ObreRo.FormFundControlPerson)(
+                        Sub(person)
+                            mobileAfterCancel = Find(Of TextEdit)(person, "TxtMobile").Text
+                            Find(Of TextEdit)(person, "TxtMobile").Text = "012-5556666"
+                            Dim wz = Find(Of DevExpress.XtraWizard.WizardControl)(person, "WizardControl1")
+                            WizardButton(wz, wz.NextText).PerformClick()
+                            WizardButton(wz, wz.NextText).PerformClick()
+                            WizardButton(wz, wz.FinishText).PerformClick()
+                        End Sub)
+                    wizard.BtnEdit.PerformClick()
+                    WhenShown(Of ObreRo.FormFundControlPerson)(Sub(person) mobileAfterFinish = Find(Of TextEdit)(person, "TxtMobile").Text)
+                    wizard.BtnEdit.PerformClick()
+                    wizard.BtnNew.PerformClick()
+                End Sub)
+        Assert.Equal({"Successfully Saved", "Kindly Setup Fund Amla first in Fund Wizard"}, Messages.ToArray())
+        Assert.Equal(DialogResult.Cancel, cancelled)
+        Assert.Equal("012-3334444", mobileAfterCancel)
+        Assert.Equal("012-5556666", mobileAfterFinish)
+        Assert.Equal("012-5556666", FendarenServices.SDFTranService.GetAmlaControlPersonByPrincipalAndControlPerson("P0001", "CP0001")(0).Mobile)
+        Assert.Equal(1, FendarenServices.SDFTranService.GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson("FUND03", "P0001", "CP0001").Rows.Count)
+        Assert.Equal("3 Jalan Contoh", FendarenServices.SDFTranService.GetAddressByFundCodeAndPrincipal("FUND03", "CP0001")(0).Address)
+    End Sub
+
     <Fact>
     Public Sub UtfAdHocProcessReportsTheReimportPeriodAndTheReUnitisedStock()
         SignIn()

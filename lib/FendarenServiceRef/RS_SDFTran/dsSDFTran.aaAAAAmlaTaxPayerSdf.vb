@@ -6,7 +6,7 @@ Namespace RS_SDFTran
             Inherits FendarenDataTable(Of aaAAAAmlaTaxPayerSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAAAmlaTaxPayerSdf", "Principal", GetType(String), "ControlPerson", GetType(String))
+                MyBase.New("aaAAAAmlaTaxPayerSdf", "qFundCode", GetType(String), "Principal", GetType(String), "ControlPerson", GetType(String), "qCountryID", GetType(String), "TIN", GetType(String), "Reason", GetType(String), "ReasonDetails", GetType(String))
             End Sub
 
             Public Function NewaaAAAAmlaTaxPayerSdfRow() As aaAAAAmlaTaxPayerSdfRow
