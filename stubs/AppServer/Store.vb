@@ -282,7 +282,7 @@ Public Module Store
             If order.Success AndAlso source.Columns.Contains(order.Groups(1).Value) Then sort = "[" & order.Groups(1).Value & "]" & order.Groups(2).Value
             Dim found As DataRow()
             Try
-                found = source.Select(StoreCondition(criteria), sort)
+                found = source.Select(StoreCondition(criteria, source), sort)
             Catch ex As Exception
                 found = source.Select()
             End Try
@@ -310,11 +310,12 @@ Public Module Store
     End Function
 
     ''' <summary>
-    ''' The criteria as the store's Select reads them: without the tables' one-letter aliases, and
+    ''' The criteria as the store's Select reads them: without the tables' one-letter aliases (but a
+    ''' column a join added under its alias, B.qFundCode, is read as such), and
     ''' with each date in quotes written as the store keeps dates (2026-12-14T00:00:00).
     ''' </summary>
-    Private Function StoreCondition(ByVal criteria As String) As String
-        Dim condition As String = Regex.Replace(If(criteria, ""), "(?<![\w'])[A-Za-z]\.(?=[A-Za-z_])", "")
+    Private Function StoreCondition(ByVal criteria As String, ByVal source As DataTable) As String
+        Dim condition As String = Regex.Replace(If(criteria, ""), "(?<![\w'])[A-Za-z]\.([A-Za-z_]\w*)", Function(m) If(source.Columns.Contains(m.Value), "[" & m.Value & "]", m.Groups(1).Value))
         condition = Regex.Replace(condition, "'([^']*)'", Function(m)
                                                               Dim value As Date
                                                               If Regex.IsMatch(m.Groups(1).Value, "^\s*\d{1,4}[-/ ]([A-Za-z]{3,9}|\d{1,2})[-/ ]\d{1,4}(\s.*)?$") AndAlso Date.TryParse(m.Groups(1).Value, value) Then Return "'" & Text(value) & "'"
@@ -355,7 +356,7 @@ Public Module Store
             Dim rows As DataTable = LookUpSource(Regex.Replace(selectParts.Groups(2).Value.Trim(), "^dbo\.", "", RegexOptions.IgnoreCase))
             Dim view As New DataView(rows)
             Try
-                view.RowFilter = StoreCondition(selectParts.Groups(3).Value)
+                view.RowFilter = StoreCondition(selectParts.Groups(3).Value, rows)
             Catch ex As Exception
             End Try
             Dim columns As String() = selectParts.Groups(1).Value.Split(","c).Select(Function(c) Unaliased(c.Trim())).Where(Function(c) rows.Columns.Contains(c)).ToArray()

@@ -40,6 +40,75 @@ Public Class Jobs61ETests
         Assert.Equal({"MY", "SG", "US", "GB", "DE", "JP"}, countries)
     End Sub
 
+    ' PORTFOLIO > Setting > General SDF Wizard > Fund AMLA: New offers the funds with no AMLA record and adds
+    ' one for the fund chosen; Edit of it saves a change; Edit of the shipped record opens it whole, and its
+    ' Cancel stores nothing.
+    <Fact>
+    Public Sub FundAmlaWizardAddsAndChangesARecord()
+        SignIn()
+        Dim oUC As New UC_SDF
+        Dim offered As String() = Nothing, added As List(Of String) = Nothing, changed As List(Of String) = Nothing, shown As String = Nothing
+        ' What the user enters on New: the client, then the individual's details and tax declaration.
+        Dim entries As New Dictionary(Of String, Object) From {{"CmbClientCode", "P0002"}, {"CmbClientType", "Individual"}, {"CmbSalutation", "Ms"}, {"TxtSurName", "Lee"},
+            {"TxtFirstName", "Mei"}, {"TxtOtherName", "N/A"}, {"CmbGender", "Female"}, {"CmbMaritalStatus", "Single"}, {"CmbRace", "Chinese"}, {"CMBNationality", "Others"},
+            {"dtDOB", New Date(1990, 5, 1)}, {"CmbReligion", "Buddhist"}, {"CmbAnnualIncome", "Up to RM50,000"}, {"cmbSourceIncome", "Savings"}, {"TxtICNumber", "900501-10-1234"},
+            {"CboOccupation", "Clerical"}, {"TxtTel", "03-1"}, {"TxtMobile", "012-1"}, {"TxtEmail", "mei@localhost"}, {"TxtAddress", "2 Jalan"}, {"TxtPostCode", "40000"},
+            {"CmbCountry", "MY"}, {"TxtState", "SGR"}, {"TxtCity", "SHA"}, {"TxtMailingAddress", "2 Jalan"}, {"TxtMailPostcode", "40000"}, {"CMBMailCountry", "MY"},
+            {"TxtMailState", "SGR"}, {"TxtMailCity", "SHA"}, {"TxtIncomeTax", "IG1"}, {"CmbRisk", "Low"}, {"CmbBirthCountry", "MY"}, {"CmbBirthTown", "SHA"},
+            {"CmbTaxDeclare", "Tax resident of Malaysia and do not have tax residency with other countries"}}
+        Dim finish = Sub(f As FormFundAMLA)
+                         Dim steps As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl1")
+                         Do While steps.SelectedPageIndex < 6
+                             Dim page As Integer = steps.SelectedPageIndex
+                             WizardButton(steps, steps.NextText).PerformClick()
+                             Assert.True(steps.SelectedPageIndex > page, "stopped on " & steps.SelectedPage.Name & " " & String.Join(" | ", Messages))
+                         Loop
+                         WizardButton(steps, steps.FinishText).PerformClick()
+                     End Sub
+        Try
+            OpenTab(oUC, "General SDF Wizard",
+                    Sub()
+                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
+                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
+                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       PickFromList(f, "CmbFundCode", "FUND01", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                       offered = Listed(Find(Of LookUpEdit)(f, "CmbFundCode"), "qFundCode")
+                                                       For Each entry In entries
+                                                           CObj(Find(Of Control)(f, entry.Key)).EditValue = entry.Value
+                                                       Next
+                                                       finish(f)
+                                                   End Sub)
+                        wizard.BtnNew.PerformClick()
+                        added = ListedIn(wizard.GridMain, "qFundCode")
+                        wizard.BandedGridView1.FocusedRowHandle = added.IndexOf("FUND01")
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       Find(Of TextEdit)(f, "TxtSurName").EditValue = "Leong"
+                                                       finish(f)
+                                                   End Sub)
+                        DoubleClickGrid(wizard.GridMain)
+                        changed = ListedIn(wizard.GridMain, "Surname")
+                        wizard.BandedGridView1.FocusedRowHandle = ListedIn(wizard.GridMain, "qFundCode").IndexOf("FUND03")
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       shown = Find(Of TextEdit)(f, "TxtSurName").Text & "|" & Convert.ToString(Find(Of Control)(f, "CmbRisk").Text)
+                                                       Find(Of TextEdit)(f, "TxtSurName").EditValue = "Other"
+                                                       Dim steps As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl1")
+                                                       WizardButton(steps, steps.CancelText).PerformClick()
+                                                   End Sub)
+                        DoubleClickGrid(wizard.GridMain)
+                    End Sub)
+            Assert.Contains("FUND01", offered)
+            Assert.DoesNotContain("FUND03", offered)
+            Assert.Contains("New Fund AMLA Added.", Messages)
+            Assert.Contains("FUND01", added)
+            Assert.Contains("Leong", changed)
+            Assert.Equal("Tan|Low", shown)
+            Assert.Equal("Tan", AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND03'")(0)("Surname"))
+        Finally
+            AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND01")
+        End Try
+    End Sub
+
     ' PORTFOLIO > Integration: Bloomberg AIM, Import Report: the trades uploaded on the business date chosen.
     <Fact>
     Public Sub BloombergAimImportReportListsTheTradesUploadedOnTheDate()

@@ -43,7 +43,7 @@ Public Class ScreensOfPiece3Tests
                                            Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
                                            Assert.Equal(New String() {"General Setting", "Equity Setting"}, tree.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
                                            Dim general As TreeNode = tree.Nodes(0)
-                                           Assert.Equal(New String() {"Country", "Currency"}, general.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
+                                           Assert.Equal(New String() {"Country", "Currency", "Fund AMLA"}, general.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
                                            Assert.Equal("COUNTRY", general.Nodes(0).Tag.ToString())
                                            Assert.Empty(tree.Nodes(1).Nodes)
                                            ' The tree's icons come from the screen's image list (its .resx image stream).
