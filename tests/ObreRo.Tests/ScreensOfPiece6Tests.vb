@@ -1134,26 +1134,35 @@ Public Class ScreensOfPiece6Tests
     <Fact>
     Public Sub LoanPaymentsAreAgedByTenor()
         SignIn()
+        ' Loan > Transaction: a drawdown of a loan for a fund, and an event (the link of that name) booked on the
+        ' loan's holding in a fund, chosen in the holding list.
+        Dim drawDown = Sub(screen As UcRLLoanTransaction, loan As String, fund As String, amount As Decimal)
+                           screen.cmbLoanAccCode.SetMyValue(loan)
+                           screen.cmbFundCode.SetMyValue(fund)
+                           screen.dtpTradeDate.EditValue = New Date(2026, 12, 17)
+                           screen.calcPrincipalAmt.Value = amount
+                           screen.btnSave.PerformClick()
+                       End Sub
+        Dim book = Sub(screen As UcRLLoanTransaction, linkText As String, loan As String, fund As String, onDate As Date, principal As Decimal, interest As Decimal)
+                       Dim link As LinkLabel = UiDriver.AllControls(screen).OfType(Of LinkLabel)().First(Function(l) l.Text = linkText)
+                       GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                       WhenShown(Of FormRLLoanHolding)(Sub(f)
+                                                           PickFromList(f, "cmbLoanAccCode", loan)
+                                                           f.btnList.PerformClick()
+                                                           f.gvLoan.FocusedRowHandle = ListedIn(f.gcLoan, "qFundCode").IndexOf(fund)
+                                                           f.btnSelect.PerformClick()
+                                                       End Sub)
+                       screen.btnHolding.PerformClick()
+                       screen.dtpTradeDate.EditValue = onDate
+                       screen.dtpAccDate.EditValue = onDate
+                       screen.calcPrincipalAmt.Value = principal
+                       screen.calcInterestAmt.Value = interest
+                       screen.btnSave.PerformClick()
+                   End Sub
         Dim repayment As New UcRLLoanTransaction
         OpenTab(repayment, "Loan Transaction", Sub()
-                                                   repayment.cmbLoanAccCode.SetMyValue("LOANAP97")
-                                                   repayment.cmbFundCode.SetMyValue("FUND02")
-                                                   repayment.dtpTradeDate.EditValue = New Date(2026, 12, 17)
-                                                   repayment.calcPrincipalAmt.Value = 200000D
-                                                   repayment.btnSave.PerformClick()
-                                                   Dim link As LinkLabel = UiDriver.AllControls(repayment).OfType(Of LinkLabel)().First(Function(l) l.Text = "Payment Installment")
-                                                   GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-                                                   WhenShown(Of FormRLLoanHolding)(Sub(f)
-                                                                                       PickFromList(f, "cmbLoanAccCode", "LNAGE962")
-                                                                                       f.btnList.PerformClick()
-                                                                                       f.gvLoan.FocusedRowHandle = 0
-                                                                                       f.btnSelect.PerformClick()
-                                                                                   End Sub)
-                                                   repayment.btnHolding.PerformClick()
-                                                   repayment.dtpAccDate.EditValue = New Date(2026, 12, 17)
-                                                   repayment.calcPrincipalAmt.Value = 5000D
-                                                   repayment.calcInterestAmt.Value = 283.33D
-                                                   repayment.btnSave.PerformClick()
+                                                   drawDown(repayment, "LOANAP97", "FUND02", 200000D)
+                                                   book(repayment, "Payment Installment", "LNAGE962", "FUND02", New Date(2026, 12, 17), 5000D, 283.33D)
                                                End Sub)
         Dim uc As New UcRLAgingAnalysis
         Dim afterZeroTenor As Object = "not generated"
@@ -1218,27 +1227,9 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({200000D, 8850D, 97850D, 111000D}, {"OSPmtPrincipal", "OSPmtInt", "OvrDueRange3", "OvrDueRange5"}.Select(Function(c) CDec(owed(c))))
         Dim more As New UcRLLoanTransaction
         OpenTab(more, "Loan Transaction", Sub()
-                                              more.cmbLoanAccCode.SetMyValue("LOANAP97")
-                                              more.cmbFundCode.SetMyValue("FUND01")
-                                              more.dtpTradeDate.EditValue = New Date(2026, 12, 17)
-                                              more.calcPrincipalAmt.Value = 100000D
-                                              more.btnSave.PerformClick()
-                                              For Each booked In {("Payment Installment", "FUND02", New Date(2026, 12, 17), 105000D, 9000D), ("Interest Capitalise", "FUND01", New Date(2028, 8, 1), 6000D, 6000D)}
-                                                  Dim link As LinkLabel = UiDriver.AllControls(more).OfType(Of LinkLabel)().First(Function(l) l.Text = booked.Item1)
-                                                  GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-                                                  WhenShown(Of FormRLLoanHolding)(Sub(f)
-                                                                                      PickFromList(f, "cmbLoanAccCode", "LOANAP97")
-                                                                                      f.btnList.PerformClick()
-                                                                                      f.gvLoan.FocusedRowHandle = ListedIn(f.gcLoan, "qFundCode").IndexOf(booked.Item2)
-                                                                                      f.btnSelect.PerformClick()
-                                                                                  End Sub)
-                                                  more.btnHolding.PerformClick()
-                                                  more.dtpTradeDate.EditValue = booked.Item3
-                                                  more.dtpAccDate.EditValue = booked.Item3
-                                                  more.calcPrincipalAmt.Value = booked.Item4
-                                                  more.calcInterestAmt.Value = booked.Item5
-                                                  more.btnSave.PerformClick()
-                                              Next
+                                              drawDown(more, "LOANAP97", "FUND01", 100000D)
+                                              book(more, "Payment Installment", "LOANAP97", "FUND02", New Date(2026, 12, 17), 105000D, 9000D)
+                                              book(more, "Interest Capitalise", "LOANAP97", "FUND01", New Date(2028, 8, 1), 6000D, 6000D)
                                           End Sub)
         Dim again As New UcRLAgingAnalysis
         Dim paidOnOne As List(Of DataRow) = Nothing, capitalised As List(Of DataRow) = Nothing
