@@ -172,7 +172,9 @@ Public Class SDFGrid
                     fAMLA.CmbBirthTown.SetMyValue(DTAMLA(0).BirthTown)
                     fAMLA.CmbBirthCountry.SetMyValue(DTAMLA(0).BirthCountry)
 
-                    fAMLA.CmbTaxDeclare.EditValue = DTAMLA(0).TaxDeclareCP
+                    ' The declaration boxes hold sentences; the saves store the code of the position picked.
+                    Dim strTaxCodes() As String = {"MNT", "MT", "NMNT", "NMT"}
+                    fAMLA.CmbTaxDeclare.SelectedIndex = Array.IndexOf(strTaxCodes, DTAMLA(0).TaxDeclareCP)
                     fAMLA.CmbSalutationCP.EditValue = DTAMLA(0).Salutation
                     fAMLA.TxtSurnameCP.EditValue = DTAMLA(0).Surname
                     fAMLA.TxtFirstnameCP.EditValue = DTAMLA(0).Firstname
@@ -212,8 +214,8 @@ Public Class SDFGrid
                     fAMLA.CmbPLPCP.EditValue = DTAMLA(0).ControlPLP
                     fAMLA.CmbPTCP.EditValue = DTAMLA(0).ControlPT
                     fAMLA.CmbPLACP.EditValue = DTAMLA(0).ControlPLA
-                    fAMLA.CmbTaxDeclareCP.EditValue = DTAMLA(0).TaxDeclareCP
-                    fAMLA.CmbTaxDeclareCPR.EditValue = DTAMLA(0).TaxDeclare
+                    fAMLA.CmbTaxDeclareCP.SelectedIndex = Array.IndexOf(strTaxCodes, DTAMLA(0).TaxDeclareCP)
+                    fAMLA.CmbTaxDeclareCPR.SelectedIndex = Array.IndexOf(strTaxCodes, DTAMLA(0).TaxDeclare)
                     fAMLA.TxtLegalNameCP.EditValue = DTAMLA(0).RelevantLegalName
                     Dim ss As String
                     ss = BandedGridView1.GetRowCellDisplayText(BandedGridView1.FocusedRowHandle, "qFundCode")

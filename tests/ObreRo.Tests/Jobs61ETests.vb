@@ -41,13 +41,15 @@ Public Class Jobs61ETests
     End Sub
 
     ' PORTFOLIO > Setting > General SDF Wizard > Fund AMLA: New offers the funds with no AMLA record and adds
-    ' one for the fund chosen; Edit of it saves a change; Edit of the shipped record opens it whole, and its
-    ' Cancel stores nothing.
+    ' one for the fund chosen; Edit of it shows the stored tax declarations selected, with the tax grid of one
+    ' with other countries on, and saves a change, keeping them; Edit of the shipped record opens it whole,
+    ' and its Cancel stores nothing.
     <Fact>
     Public Sub FundAmlaWizardAddsAndChangesARecord()
         SignIn()
         Dim oUC As New UC_SDF
         Dim offered As String() = Nothing, added As List(Of String) = Nothing, changed As List(Of String) = Nothing, shown As String = Nothing
+        Dim declared As Object() = Nothing, storedNew As String = Nothing
         ' What the user enters on New: the client, then the individual's details and tax declaration.
         Dim entries As New Dictionary(Of String, Object) From {{"CmbClientCode", "P0002"}, {"CmbClientType", "Individual"}, {"CmbSalutation", "Ms"}, {"TxtSurName", "Lee"},
             {"TxtFirstName", "Mei"}, {"TxtOtherName", "N/A"}, {"CmbGender", "Female"}, {"CmbMaritalStatus", "Single"}, {"CmbRace", "Chinese"}, {"CMBNationality", "Others"},
@@ -55,7 +57,7 @@ Public Class Jobs61ETests
             {"CboOccupation", "Clerical"}, {"TxtTel", "03-1"}, {"TxtMobile", "012-1"}, {"TxtEmail", "mei@localhost"}, {"TxtAddress", "2 Jalan"}, {"TxtPostCode", "40000"},
             {"CmbCountry", "MY"}, {"TxtState", "SGR"}, {"TxtCity", "SHA"}, {"TxtMailingAddress", "2 Jalan"}, {"TxtMailPostcode", "40000"}, {"CMBMailCountry", "MY"},
             {"TxtMailState", "SGR"}, {"TxtMailCity", "SHA"}, {"TxtIncomeTax", "IG1"}, {"CmbRisk", "Low"}, {"CmbBirthCountry", "MY"}, {"CmbBirthTown", "SHA"},
-            {"CmbTaxDeclare", "Tax resident of Malaysia and do not have tax residency with other countries"}}
+            {"CmbTaxDeclare", "Tax resident of Malaysia and have tax residency with other countries"}}
         Dim finish = Sub(f As FormFundAMLA)
                          Dim steps As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl1")
                          Do While steps.SelectedPageIndex < 6
@@ -81,8 +83,11 @@ Public Class Jobs61ETests
                                                    End Sub)
                         wizard.BtnNew.PerformClick()
                         added = ListedIn(wizard.GridMain, "qFundCode")
+                        storedNew = Convert.ToString(AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND01'")(0)("TaxDeclareCP"))
                         wizard.BandedGridView1.FocusedRowHandle = added.IndexOf("FUND01")
                         WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       declared = {Find(Of ComboBoxEdit)(f, "CmbTaxDeclare").SelectedIndex, Find(Of ComboBoxEdit)(f, "CmbTaxDeclareCP").SelectedIndex,
+                                                                   Find(Of ComboBoxEdit)(f, "CmbTaxDeclareCPR").SelectedIndex, Find(Of GridControl)(f, "GridControl1").Enabled}
                                                        Find(Of TextEdit)(f, "TxtSurName").EditValue = "Leong"
                                                        finish(f)
                                                    End Sub)
@@ -102,6 +107,12 @@ Public Class Jobs61ETests
             Assert.Contains("New Fund AMLA Added.", Messages)
             Assert.Contains("FUND01", added)
             Assert.Contains("Leong", changed)
+            ' New stores the code of the sentence picked; Edit selects the sentence of each stored code
+            ' (MT, MT, and MNT on TaxDeclare) and its save keeps them.
+            Assert.Equal("MT", storedNew)
+            Assert.Equal(New Object() {1, 1, 0, True}, declared)
+            Dim stored As DataRow = AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND01'")(0)
+            Assert.Equal("MT|MNT", stored("TaxDeclareCP") & "|" & stored("TaxDeclare"))
             Assert.Equal("Tan|Low", shown)
             Assert.Equal("Tan", AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND03'")(0)("Surname"))
         Finally
