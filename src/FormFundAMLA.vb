@@ -85,9 +85,9 @@ Partial Public Class FormFundAMLA
     ''' Rows must not be moved between them directly, because a DataRow belongs to exactly one
     ''' table.
     ''' </summary>
-    Private DTTaxIndividual As FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAATaxPayerSdfDataTable
-    Private DTTaxCPR As FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAATaxPayerSdfDataTable
-    Private DTTaxCP As FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAATaxPayerSdfDataTable
+    Private DTTaxIndividual As New FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAATaxPayerSdfDataTable
+    Private DTTaxCPR As New FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAATaxPayerSdfDataTable
+    Private DTTaxCP As New FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAATaxPayerSdfDataTable
 
     ''' <summary>
     ''' These untyped DataTables parallel the typed tax tables above. A column name that does not

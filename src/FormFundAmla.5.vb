@@ -329,8 +329,8 @@ Partial Public Class FormFundAMLA
 
     Private Sub LoadDataToGridCP()
         Try
-            DTTaxCP = GridControl2.DataSource
-            Dim dr As DataRow = DTTaxCP.NewRow
+            Dim dtCP As DataTable = GridControl2.DataSource
+            Dim dr As DataRow = dtCP.NewRow
             dr.Item("qClientCode") = CmbClientCode.Text
             ' Taken from the combo's text, so a blank selection is stored as an empty string.
             dr.Item("qControlPersonCode") = CmbControlPersonCode.Text
@@ -338,7 +338,7 @@ Partial Public Class FormFundAMLA
             dr.Item("TIN") = ""
             dr.Item("Reason") = ""
             dr.Item("ReasonDetails") = ""
-            DTTaxCP.Rows.Add(dr)
+            dtCP.Rows.Add(dr)
             GridControl2.Focus()
         Catch exc As Exception
             If ExceptionPolicy.HandleException(exc, "PresentationPolicy") Then

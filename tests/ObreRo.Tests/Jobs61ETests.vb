@@ -40,6 +40,35 @@ Public Class Jobs61ETests
         Assert.Equal({"MY", "SG", "US", "GB", "DE", "JP"}, countries)
     End Sub
 
+    ' Fund AMLA's wizard: Next up to that page, each Next moving on.
+    Private Shared Sub NextTo(ByVal f As FormFundAMLA, ByVal last As Integer)
+        Dim steps As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl1")
+        Do While steps.SelectedPageIndex < last
+            Dim page As Integer = steps.SelectedPageIndex
+            WizardButton(steps, steps.NextText).PerformClick()
+            Assert.True(steps.SelectedPageIndex > page, "stopped on " & steps.SelectedPage.Name & " " & String.Join(" | ", Messages))
+        Loop
+    End Sub
+
+    Private Shared Sub FinishAmla(ByVal f As FormFundAMLA)
+        NextTo(f, 6)
+        Dim steps As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl1")
+        WizardButton(steps, steps.FinishText).PerformClick()
+    End Sub
+
+    ' Presses the tax grid's Search and types a country and TIN into the row it lists last.
+    Private Shared Sub TypeTaxRow(ByVal f As FormFundAMLA, ByVal search As String, ByVal grid As String, ByVal country As String, ByVal tin As String)
+        Press(f, search)
+        Dim view As GridView = ViewOf(f, grid)
+        view.SetRowCellValue(view.RowCount - 1, "qCountryID", country)
+        view.SetRowCellValue(view.RowCount - 1, "TIN", tin)
+    End Sub
+
+    ' The tax payer rows stored for the client, as country|TIN|control person.
+    Private Shared Function TaxRowsOf(ByVal client As String) As String()
+        Return AppServer.Store.Table("aaAAATaxPayerSdf").Select("qClientCode = '" & client & "'").Select(Function(r) String.Join("|", r("qCountryID"), r("TIN"), r("qControlPersonCode"))).ToArray()
+    End Function
+
     ' PORTFOLIO > Setting > General SDF Wizard > Fund AMLA: New offers the funds with no AMLA record and adds
     ' one for the fund chosen; Edit of it shows the stored tax declarations selected, with the tax grid of one
     ' with other countries on, and saves a change, keeping them; Edit of the shipped record opens it whole,
@@ -49,24 +78,16 @@ Public Class Jobs61ETests
         SignIn()
         Dim oUC As New UC_SDF
         Dim offered As String() = Nothing, added As List(Of String) = Nothing, changed As List(Of String) = Nothing, shown As String = Nothing
-        Dim declared As Object() = Nothing, storedNew As String = Nothing
-        ' What the user enters on New: the client, then the individual's details and tax declaration.
-        Dim entries As New Dictionary(Of String, Object) From {{"CmbClientCode", "P0002"}, {"CmbClientType", "Individual"}, {"CmbSalutation", "Ms"}, {"TxtSurName", "Lee"},
+        Dim declared As Object() = Nothing, storedNew As String = Nothing, typedClient As String = Nothing
+        Dim taxNew As String() = Nothing, taxShown As List(Of String) = Nothing
+        ' What the user enters on New after the client: the individual's details and tax declaration.
+        Dim entries As New Dictionary(Of String, Object) From {{"CmbClientType", "Individual"}, {"CmbSalutation", "Ms"}, {"TxtSurName", "Lee"},
             {"TxtFirstName", "Mei"}, {"TxtOtherName", "N/A"}, {"CmbGender", "Female"}, {"CmbMaritalStatus", "Single"}, {"CmbRace", "Chinese"}, {"CMBNationality", "Others"},
             {"dtDOB", New Date(1990, 5, 1)}, {"CmbReligion", "Buddhist"}, {"CmbAnnualIncome", "Up to RM50,000"}, {"cmbSourceIncome", "Savings"}, {"TxtICNumber", "900501-10-1234"},
             {"CboOccupation", "Clerical"}, {"TxtTel", "03-1"}, {"TxtMobile", "012-1"}, {"TxtEmail", "mei@localhost"}, {"TxtAddress", "2 Jalan"}, {"TxtPostCode", "40000"},
             {"CmbCountry", "MY"}, {"TxtState", "SGR"}, {"TxtCity", "SHA"}, {"TxtMailingAddress", "2 Jalan"}, {"TxtMailPostcode", "40000"}, {"CMBMailCountry", "MY"},
             {"TxtMailState", "SGR"}, {"TxtMailCity", "SHA"}, {"TxtIncomeTax", "IG1"}, {"CmbRisk", "Low"}, {"CmbBirthCountry", "MY"}, {"CmbBirthTown", "SHA"},
             {"CmbTaxDeclare", "Tax resident of Malaysia and have tax residency with other countries"}}
-        Dim finish = Sub(f As FormFundAMLA)
-                         Dim steps As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl1")
-                         Do While steps.SelectedPageIndex < 6
-                             Dim page As Integer = steps.SelectedPageIndex
-                             WizardButton(steps, steps.NextText).PerformClick()
-                             Assert.True(steps.SelectedPageIndex > page, "stopped on " & steps.SelectedPage.Name & " " & String.Join(" | ", Messages))
-                         Loop
-                         WizardButton(steps, steps.FinishText).PerformClick()
-                     End Sub
         Try
             OpenTab(oUC, "General SDF Wizard",
                     Sub()
@@ -76,20 +97,27 @@ Public Class Jobs61ETests
                         WhenShown(Of FormFundAMLA)(Sub(f)
                                                        PickFromList(f, "CmbFundCode", "FUND01", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
                                                        offered = Listed(Find(Of LookUpEdit)(f, "CmbFundCode"), "qFundCode")
+                                                       Answers.Enqueue(DialogResult.Yes)
+                                                       TypeInto(Find(Of LookUpEdit)(f, "CmbClientCode"), "P0002")
+                                                       typedClient = Find(Of LookUpEdit)(f, "CmbClientCode").Text
                                                        For Each entry In entries
                                                            CObj(Find(Of Control)(f, entry.Key)).EditValue = entry.Value
                                                        Next
-                                                       finish(f)
+                                                       NextTo(f, 2)
+                                                       TypeTaxRow(f, "BtnSearch", "GridControl1", "SG", "S1234567A")
+                                                       FinishAmla(f)
                                                    End Sub)
                         wizard.BtnNew.PerformClick()
                         added = ListedIn(wizard.GridMain, "qFundCode")
                         storedNew = Convert.ToString(AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND01'")(0)("TaxDeclareCP"))
+                        taxNew = TaxRowsOf("P0002")
                         wizard.BandedGridView1.FocusedRowHandle = added.IndexOf("FUND01")
                         WhenShown(Of FormFundAMLA)(Sub(f)
                                                        declared = {Find(Of ComboBoxEdit)(f, "CmbTaxDeclare").SelectedIndex, Find(Of ComboBoxEdit)(f, "CmbTaxDeclareCP").SelectedIndex,
                                                                    Find(Of ComboBoxEdit)(f, "CmbTaxDeclareCPR").SelectedIndex, Find(Of GridControl)(f, "GridControl1").Enabled}
+                                                       taxShown = ListedIn(Find(Of GridControl)(f, "GridControl1"), "TIN")
                                                        Find(Of TextEdit)(f, "TxtSurName").EditValue = "Leong"
-                                                       finish(f)
+                                                       FinishAmla(f)
                                                    End Sub)
                         DoubleClickGrid(wizard.GridMain)
                         changed = ListedIn(wizard.GridMain, "Surname")
@@ -115,8 +143,129 @@ Public Class Jobs61ETests
             Assert.Equal("MT|MNT", stored("TaxDeclareCP") & "|" & stored("TaxDeclare"))
             Assert.Equal("Tan|Low", shown)
             Assert.Equal("Tan", AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND03'")(0)("Surname"))
+            ' The client typed new is taken; the individual's tax row typed after Search is stored under it,
+            ' shown again on Edit, and kept once by the Edit's save.
+            Assert.Equal("P0002", typedClient)
+            Assert.Equal({"SG|S1234567A|N/A"}, taxNew)
+            Assert.Equal({"S1234567A"}, taxShown)
+            Assert.Equal({"SG|S1234567A|N/A"}, TaxRowsOf("P0002"))
         Finally
             AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND01")
+            AppServer.Store.Delete("aaAAATaxPayerSdf", "qClientCode", "P0002")
+        End Try
+    End Sub
+
+    ' What the user enters on the control person's two pages, its tax declaration the first sentence.
+    Private Shared ReadOnly ControlPersonEntries As New Dictionary(Of String, Object) From {{"CmbSalutationCP", "Mr"}, {"TxtSurnameCP", "Wong"}, {"TxtFirstnameCP", "Kit"},
+        {"TxtOthernameCP", "N/A"}, {"CmbGenderCP", "Male"}, {"CmbMaritalStatusCP", "Married"}, {"CmbRaceCP", "Chinese"}, {"CmbNationalityCP", "Others"}, {"dtDobCP", New Date(1970, 3, 3)},
+        {"CmbReligionCP", "Others"}, {"CmbAnnualIncomeCP", "Above RM300,000"}, {"CmbSourceIncomeCP", "Business"}, {"TxtICNumberCP", "700303-10-3333"}, {"CmbOccupationCP", "Director"},
+        {"TxtTelCP", "03-3"}, {"TxtMobileCP", "012-3"}, {"TxtEmailCP", "kit@localhost"}, {"TxtAddressCP", "3 Jalan"}, {"TxtPostcodeCP", "50000"}, {"CmbCountryCP", "MY"},
+        {"CmbStateCP", "KUL"}, {"CmbCityCP", "KL"}, {"TxtMailAddressCP", "3 Jalan"}, {"TxtMailPostcodeCP", "50000"}, {"CmbMailCountryCP", "MY"}, {"CmbMailStateCP", "KUL"},
+        {"CmbMailCityCP", "KL"}, {"TxtIncomeTaxCP", "IG3"}, {"CmbRiskCP", "Medium"}, {"CmbBirthCountryCP", "MY"}, {"CmbBirthTownCP", "KL"}, {"CmbPLPCP", "Control by ownership"},
+        {"CmbPTCP", "Other"}, {"CmbPLACP", "Other - equivalent"}, {"TxtLegalNameCP", "Wong Kit"},
+        {"CmbTaxDeclareCP", "Tax resident of Malaysia and do not have tax residency with other countries"}}
+
+    Private Shared Sub Enter(ByVal f As FormFundAMLA, ByVal entries As Dictionary(Of String, Object))
+        For Each entry In entries
+            CObj(Find(Of Control)(f, entry.Key)).EditValue = entry.Value
+        Next
+    End Sub
+
+    ' Fund AMLA, New of a corporate client with a control person (a Passive NFE): saved with no tax grid's
+    ' Search pressed, with the control person's details; its Edit saves a change of the mobile, and a tax
+    ' row typed on the control person's page after its Search is stored once.
+    <Fact>
+    Public Sub FundAmlaSavesACorporateClientWithAControlPerson()
+        SignIn()
+        Dim oUC As New UC_SDF
+        Dim saved As String = Nothing, changed As String = Nothing
+        Dim corporate As New Dictionary(Of String, Object) From {{"CmbClientType", "Corporate"}, {"TxtCompanyRegNo", "201901000001"}, {"TxtCorporateName", "Contoh Sdn Bhd"},
+            {"TxtDepartment", "Finance"}, {"CmbEntityType", "Passive NFE"}, {"DtpInceptionDate", New Date(2019, 1, 1)}, {"CmbCorpStatus", "Unlisted"}, {"CmbCorpIncomeSource", "Business"},
+            {"CmbTaxDeclareCPR", "Tax resident of Malaysia and do not have tax residency with other countries"}}
+        Dim amla As Func(Of String) = Function()
+                                          Dim row As DataRow = AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND02'")(0)
+                                          Return String.Join("|", row("qClientCode"), row("CorporateName"), row("EntityType"), row("Surname"), row("Mobile"), row("TaxDeclare"), row("TaxDeclareCP"))
+                                      End Function
+        Try
+            OpenTab(oUC, "General SDF Wizard",
+                    Sub()
+                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
+                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
+                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       PickFromList(f, "CmbFundCode", "FUND02", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                       Answers.Enqueue(DialogResult.Yes)
+                                                       TypeInto(Find(Of LookUpEdit)(f, "CmbClientCode"), "C0001")
+                                                       Enter(f, corporate)
+                                                       Enter(f, ControlPersonEntries)
+                                                       FinishAmla(f)
+                                                   End Sub)
+                        wizard.BtnNew.PerformClick()
+                        saved = amla()
+                        wizard.BandedGridView1.FocusedRowHandle = ListedIn(wizard.GridMain, "qFundCode").IndexOf("FUND02")
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       Find(Of TextEdit)(f, "TxtMobileCP").EditValue = "012-9"
+                                                       Find(Of ComboBoxEdit)(f, "CmbTaxDeclareCP").SelectedIndex = 3
+                                                       NextTo(f, 5)
+                                                       TypeTaxRow(f, "BtnSearchCP", "GridControl2", "SG", "T9")
+                                                       FinishAmla(f)
+                                                   End Sub)
+                        DoubleClickGrid(wizard.GridMain)
+                        changed = amla()
+                    End Sub)
+            Assert.Contains("New Fund AMLA Added.", Messages)
+            Assert.Equal("C0001|Contoh Sdn Bhd|Passive NFE|Wong|012-3|MNT|MNT", saved)
+            Assert.Contains("AMLA's Changes Saved.", Messages)
+            Assert.Equal("C0001|Contoh Sdn Bhd|Passive NFE|Wong|012-9|MNT|NMT", changed)
+            Assert.Equal({"SG|T9|N/A"}, TaxRowsOf("C0001"))
+        Finally
+            AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND02")
+            AppServer.Store.Delete("aaAAATaxPayerSdf", "qClientCode", "C0001")
+        End Try
+    End Sub
+
+    ' Fund AMLA, New of a Controlling Person: a control person code typed new is taken once the user agrees to
+    ' create it, the wizard moves on, and the record and the control person's tax row are stored under that
+    ' code, which a later New offers.
+    <Fact>
+    Public Sub FundAmlaAddsAControllingPersonOfANewCode()
+        SignIn()
+        Dim oUC As New UC_SDF
+        Dim offered As String() = Nothing
+        Try
+            OpenTab(oUC, "General SDF Wizard",
+                    Sub()
+                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
+                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
+                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       PickFromList(f, "CmbFundCode", "FUND05", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                       PickFromList(f, "CmbClientCode", "P0001", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                       Find(Of ComboBoxEdit)(f, "CmbClientType").EditValue = "Controlling Person"
+                                                       Answers.Enqueue(DialogResult.Yes)
+                                                       TypeInto(Find(Of LookUpEdit)(f, "CmbControlPersonCode"), "CP0005")
+                                                       Assert.Equal("CP0005", Find(Of LookUpEdit)(f, "CmbControlPersonCode").EditValue)
+                                                       Enter(f, ControlPersonEntries)
+                                                       Find(Of ComboBoxEdit)(f, "CmbTaxDeclareCP").SelectedIndex = 1
+                                                       NextTo(f, 5)
+                                                       TypeTaxRow(f, "BtnSearchCP", "GridControl2", "GB", "G1")
+                                                       FinishAmla(f)
+                                                   End Sub)
+                        wizard.BtnNew.PerformClick()
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       PickFromList(f, "CmbControlPersonCode", Nothing, DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                       offered = Listed(Find(Of LookUpEdit)(f, "CmbControlPersonCode"), "qControlPersonCode")
+                                                   End Sub)
+                        wizard.BtnNew.PerformClick()
+                    End Sub)
+            Assert.Contains("New Fund AMLA Added.", Messages)
+            Dim stored As DataRow = AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND05'")(0)
+            Assert.Equal("P0001|Controlling Person|CP0005|Wong", String.Join("|", stored("qClientCode"), stored("ClientType"), stored("qControlPersonCode"), stored("Surname")))
+            Assert.Equal({"GB|G1|CP0005"}, TaxRowsOf("P0001"))
+            Assert.Contains("CP0005", offered)
+        Finally
+            AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND05")
+            AppServer.Store.Delete("aaAAATaxPayerSdf", "qClientCode", "P0001")
         End Try
     End Sub
 

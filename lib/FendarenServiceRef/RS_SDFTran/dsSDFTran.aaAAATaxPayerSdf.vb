@@ -6,7 +6,7 @@ Namespace RS_SDFTran
             Inherits FendarenDataTable(Of aaAAATaxPayerSdfRow)
 
             Public Sub New()
-                MyBase.New("aaAAATaxPayerSdf", "ClientCode", GetType(String))
+                MyBase.New("aaAAATaxPayerSdf", "qClientCode", GetType(String), "qControlPersonCode", GetType(String), "qCountryID", GetType(String), "TIN", GetType(String), "Reason", GetType(String), "ReasonDetails", GetType(String))
             End Sub
 
             Public Function NewaaAAATaxPayerSdfRow() As aaAAATaxPayerSdfRow
@@ -20,15 +20,6 @@ Namespace RS_SDFTran
             Friend Sub New(ByVal builder As DataRowBuilder)
                 MyBase.New(builder)
             End Sub
-
-            Public Property ClientCode As String
-                Get
-                    Return GetValue(Of String)("ClientCode")
-                End Get
-                Set(ByVal value As String)
-                    Me("ClientCode") = value
-                End Set
-            End Property
         End Class
 
     End Class

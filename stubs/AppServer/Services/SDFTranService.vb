@@ -31,7 +31,7 @@ Namespace Services
         End Sub
 
         Public Function GetTaxPayerByClientCode(ByVal ClientCode As String) As dsSDFTran.aaAAATaxPayerSdfDataTable Implements ISDFTranService.GetTaxPayerByClientCode
-            Return Filtered(New dsSDFTran.aaAAATaxPayerSdfDataTable, "ClientCode", ClientCode)
+            Return Filtered(New dsSDFTran.aaAAATaxPayerSdfDataTable, "qClientCode", ClientCode)
         End Function
 
         Public Sub UpdateTaxPayer(ByVal dt As dsSDFTran.aaAAATaxPayerSdfDataTable) Implements ISDFTranService.UpdateTaxPayer
