@@ -120,9 +120,9 @@ Partial Public Class FormFundAMLA
     ''' These three lookup editors are plain Private fields without WithEvents. A Handles clause
     ''' cannot target them, so their events have to be wired with AddHandler.
     ''' </summary>
-    Private cmbCountryIDIndividual As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
-    Private cmbCountryIDCPR As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
-    Private cmbCountryIDCP As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Private cmbCountryIDIndividual As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Private cmbCountryIDCPR As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Private cmbCountryIDCP As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     ''' <summary>
     ''' A Date field starts as 01/01/0001 (Date.MinValue) until it is assigned. Comparing against it
     ''' before then quietly uses that value.

@@ -56,11 +56,20 @@ Public Class Jobs61ETests
         WizardButton(steps, steps.FinishText).PerformClick()
     End Sub
 
-    ' Presses the tax grid's Search and types a country and TIN into the row it lists last.
+    ' Presses the tax grid's Search, picks a country from the list of the country cell of the row it lists
+    ' last, and types a TIN there.
     Private Shared Sub TypeTaxRow(ByVal f As FormFundAMLA, ByVal search As String, ByVal grid As String, ByVal country As String, ByVal tin As String)
         Press(f, search)
+        Application.DoEvents()
         Dim view As GridView = ViewOf(f, grid)
-        view.SetRowCellValue(view.RowCount - 1, "qCountryID", country)
+        Dim table As DataGridView = view.GridControl.Controls.OfType(Of DataGridView)().First()
+        Dim column As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = "qCountryID")
+        table.CurrentCell = table(column.Index, view.RowCount - 1)
+        table.BeginEdit(True)
+        Application.DoEvents()
+        Dim list As ComboBox = table.Controls.OfType(Of ComboBox)().Single()
+        list.SelectedIndex = list.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToList().IndexOf(country)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
         view.SetRowCellValue(view.RowCount - 1, "TIN", tin)
     End Sub
 
@@ -169,6 +178,50 @@ Public Class Jobs61ETests
         For Each entry In entries
             CObj(Find(Of Control)(f, entry.Key)).EditValue = entry.Value
         Next
+    End Sub
+
+    ' Fund AMLA, New of a corporate client alone (an Active NFE): the tax row typed on the corporate page after
+    ' its Search is stored under the client, and Edit's Search there shows it.
+    <Fact>
+    Public Sub FundAmlaStoresACorporateClientsTaxRow()
+        SignIn()
+        Dim oUC As New UC_SDF
+        Dim stored As String() = Nothing, shown As List(Of String) = Nothing
+        Dim corporate As New Dictionary(Of String, Object) From {{"CmbClientType", "Corporate"}, {"TxtCompanyRegNo", "201901000002"}, {"TxtCorporateName", "Niaga Sdn Bhd"},
+            {"TxtDepartment", "Finance"}, {"CmbEntityType", "Active NFE"}, {"DtpInceptionDate", New Date(2019, 2, 2)}, {"CmbCorpStatus", "Listed"}, {"CmbCorpIncomeSource", "Business"},
+            {"CmbTaxDeclareCPR", "Tax resident of Malaysia and have tax residency with other countries"}}
+        Try
+            OpenTab(oUC, "General SDF Wizard",
+                    Sub()
+                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
+                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
+                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       PickFromList(f, "CmbFundCode", "FUND01", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                                       Answers.Enqueue(DialogResult.Yes)
+                                                       TypeInto(Find(Of LookUpEdit)(f, "CmbClientCode"), "C0002")
+                                                       Enter(f, corporate)
+                                                       NextTo(f, 3)
+                                                       TypeTaxRow(f, "BtnSearchCPR", "GridControl3", "JP", "J7")
+                                                       FinishAmla(f)
+                                                   End Sub)
+                        wizard.BtnNew.PerformClick()
+                        stored = TaxRowsOf("C0002")
+                        wizard.BandedGridView1.FocusedRowHandle = ListedIn(wizard.GridMain, "qFundCode").IndexOf("FUND01")
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       NextTo(f, 3)
+                                                       Press(f, "BtnSearchCPR")
+                                                       shown = ListedIn(Find(Of GridControl)(f, "GridControl3"), "TIN")
+                                                   End Sub)
+                        DoubleClickGrid(wizard.GridMain)
+                    End Sub)
+            Assert.Contains("New Fund AMLA Added.", Messages)
+            Assert.Equal({"JP|J7|N/A"}, stored)
+            Assert.Equal({"J7"}, shown)
+        Finally
+            AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND01")
+            AppServer.Store.Delete("aaAAATaxPayerSdf", "qClientCode", "C0002")
+        End Try
     End Sub
 
     ' Fund AMLA, New of a corporate client with a control person (a Passive NFE): saved with no tax grid's
