@@ -40,6 +40,19 @@ Public Class Jobs61ETests
         Assert.Equal({"MY", "SG", "US", "GB", "DE", "JP"}, countries)
     End Sub
 
+    ' General SDF Wizard's Fund AMLA node, opened on the screen: its grid of records.
+    Private Shared Function OpenFundAmla(ByVal oUC As UC_SDF) As SDFGrid
+        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
+        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
+        Return AllControls(oUC).OfType(Of SDFGrid).Single()
+    End Function
+
+    Private Shared Sub Enter(ByVal f As FormFundAMLA, ByVal entries As Dictionary(Of String, Object))
+        For Each entry In entries
+            CObj(Find(Of Control)(f, entry.Key)).EditValue = entry.Value
+        Next
+    End Sub
+
     ' Fund AMLA's wizard: Next up to that page, each Next moving on.
     Private Shared Sub NextTo(ByVal f As FormFundAMLA, ByVal last As Integer)
         Dim steps As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl1")
@@ -100,18 +113,14 @@ Public Class Jobs61ETests
         Try
             OpenTab(oUC, "General SDF Wizard",
                     Sub()
-                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
-                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
-                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        Dim wizard As SDFGrid = OpenFundAmla(oUC)
                         WhenShown(Of FormFundAMLA)(Sub(f)
                                                        PickFromList(f, "CmbFundCode", "FUND01", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
                                                        offered = Listed(Find(Of LookUpEdit)(f, "CmbFundCode"), "qFundCode")
                                                        Answers.Enqueue(DialogResult.Yes)
                                                        TypeInto(Find(Of LookUpEdit)(f, "CmbClientCode"), "P0002")
                                                        typedClient = Find(Of LookUpEdit)(f, "CmbClientCode").Text
-                                                       For Each entry In entries
-                                                           CObj(Find(Of Control)(f, entry.Key)).EditValue = entry.Value
-                                                       Next
+                                                       Enter(f, entries)
                                                        NextTo(f, 2)
                                                        TypeTaxRow(f, "BtnSearch", "GridControl1", "SG", "S1234567A")
                                                        FinishAmla(f)
@@ -174,12 +183,6 @@ Public Class Jobs61ETests
         {"CmbPTCP", "Other"}, {"CmbPLACP", "Other - equivalent"}, {"TxtLegalNameCP", "Wong Kit"},
         {"CmbTaxDeclareCP", "Tax resident of Malaysia and do not have tax residency with other countries"}}
 
-    Private Shared Sub Enter(ByVal f As FormFundAMLA, ByVal entries As Dictionary(Of String, Object))
-        For Each entry In entries
-            CObj(Find(Of Control)(f, entry.Key)).EditValue = entry.Value
-        Next
-    End Sub
-
     ' Fund AMLA, New of a corporate client alone (an Active NFE): the tax row typed on the corporate page after
     ' its Search is stored under the client, and Edit's Search there shows it.
     <Fact>
@@ -193,9 +196,7 @@ Public Class Jobs61ETests
         Try
             OpenTab(oUC, "General SDF Wizard",
                     Sub()
-                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
-                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
-                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        Dim wizard As SDFGrid = OpenFundAmla(oUC)
                         WhenShown(Of FormFundAMLA)(Sub(f)
                                                        PickFromList(f, "CmbFundCode", "FUND01", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
                                                        Answers.Enqueue(DialogResult.Yes)
@@ -242,9 +243,7 @@ Public Class Jobs61ETests
         Try
             OpenTab(oUC, "General SDF Wizard",
                     Sub()
-                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
-                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
-                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        Dim wizard As SDFGrid = OpenFundAmla(oUC)
                         WhenShown(Of FormFundAMLA)(Sub(f)
                                                        PickFromList(f, "CmbFundCode", "FUND02", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
                                                        Answers.Enqueue(DialogResult.Yes)
@@ -288,9 +287,7 @@ Public Class Jobs61ETests
         Try
             OpenTab(oUC, "General SDF Wizard",
                     Sub()
-                        Dim tree As TreeView = Find(Of TreeView)(oUC, "TreeSDF")
-                        DoubleClickNode(tree, tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Fund AMLA"))
-                        Dim wizard As SDFGrid = AllControls(oUC).OfType(Of SDFGrid).Single()
+                        Dim wizard As SDFGrid = OpenFundAmla(oUC)
                         WhenShown(Of FormFundAMLA)(Sub(f)
                                                        PickFromList(f, "CmbFundCode", "FUND05", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
                                                        PickFromList(f, "CmbClientCode", "P0001", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
