@@ -45,6 +45,9 @@ Partial Public Class FormFundAMLA
             End If
 
             'save tax payer details
+            For Each row As DataRow In DTTaxCPR.Rows
+                DTTaxIndividual.ImportRow(row)
+            Next
             Call SDFTranService.UpdateTaxPayer(DTTaxIndividual)
             MessageBox.Show(MYLanguage.Str_ScriptListSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -185,8 +188,9 @@ Partial Public Class FormFundAMLA
     End Function
 
     ''' <summary>
-    ''' Saves the control-person tab. It merges the control-person tax rows into the individual
-    ''' table first, then updates or inserts the fund's record from the control-person fields.
+    ''' Saves the control-person tab. It merges the control-person tax rows (and a corporate
+    ''' client's corporate page rows) into the individual table first, then updates or inserts the
+    ''' fund's record from the control-person fields.
     ''' </summary>
     Private Function SaveCP() As Boolean
         Try
@@ -219,10 +223,13 @@ Partial Public Class FormFundAMLA
                 _taxCPR = "MNT"
             End If
 
-            ' Both branches run the same steps. ImportRow copies each control-person tax row with
-            ' its row state, so added or changed rows reach UpdateTaxPayer as such.
+            ' A corporate client with a control person also sends the corporate page's rows. ImportRow
+            ' copies each tax row with its row state, so added or changed rows reach UpdateTaxPayer as such.
             If bCorporate = True And bControlPerson = True Then
                 'save control person details
+                For Each row As DataRow In DTTaxCPR.Rows
+                    DTTaxIndividual.ImportRow(row)
+                Next
                 For Each row As DataRow In DTTaxCP.Rows
                     DTTaxIndividual.ImportRow(row)
                 Next

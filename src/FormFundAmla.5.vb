@@ -310,15 +310,15 @@ Partial Public Class FormFundAMLA
 
     Private Sub LoadDataToGridCPR()
         Try
-            DTTaxCPR = GridControl3.DataSource
-            Dim dr As DataRow = DTTaxCPR.NewRow
+            Dim dtCPR As DataTable = GridControl3.DataSource
+            Dim dr As DataRow = dtCPR.NewRow
             dr.Item("qClientCode") = CmbClientCode.Text
             dr.Item("qControlPersonCode") = "N/A"
             dr.Item("qCountryID") = ""
             dr.Item("TIN") = ""
             dr.Item("Reason") = ""
             dr.Item("ReasonDetails") = ""
-            DTTaxCPR.Rows.Add(dr)
+            dtCPR.Rows.Add(dr)
             GridControl3.Focus()
         Catch exc As Exception
             If ExceptionPolicy.HandleException(exc, "PresentationPolicy") Then

@@ -69,13 +69,17 @@ Public Class Jobs61ETests
         WizardButton(steps, steps.FinishText).PerformClick()
     End Sub
 
-    ' Presses the tax grid's Search, picks a country from the list of the country cell of the row it lists
-    ' last, and types a TIN there.
+    ' Presses the tax grid's Search (with none named, the Insert key on the grid), picks a country from the
+    ' list of the country cell of the row it lists last, and types a TIN there.
     Private Shared Sub TypeTaxRow(ByVal f As FormFundAMLA, ByVal search As String, ByVal grid As String, ByVal country As String, ByVal tin As String)
-        Press(f, search)
-        Application.DoEvents()
         Dim view As GridView = ViewOf(f, grid)
         Dim table As DataGridView = view.GridControl.Controls.OfType(Of DataGridView)().First()
+        If search Is Nothing Then
+            GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(table, {New KeyEventArgs(Keys.Insert)})
+        Else
+            Press(f, search)
+        End If
+        Application.DoEvents()
         Dim column As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = "qCountryID")
         table.CurrentCell = table(column.Index, view.RowCount - 1)
         table.BeginEdit(True)
@@ -184,12 +188,13 @@ Public Class Jobs61ETests
         {"CmbTaxDeclareCP", "Tax resident of Malaysia and do not have tax residency with other countries"}}
 
     ' Fund AMLA, New of a corporate client alone (an Active NFE): the tax row typed on the corporate page after
-    ' its Search is stored under the client, and Edit's Search there shows it.
+    ' its Search is stored under the client; a row its Edit adds by the Insert key before Search is stored
+    ' beside it, Edit's Search there shows both, and a row added after that Search is stored once.
     <Fact>
     Public Sub FundAmlaStoresACorporateClientsTaxRow()
         SignIn()
         Dim oUC As New UC_SDF
-        Dim stored As String() = Nothing, shown As List(Of String) = Nothing
+        Dim stored As String() = Nothing, inserted As String() = Nothing, shown As List(Of String) = Nothing
         Dim corporate As New Dictionary(Of String, Object) From {{"CmbClientType", "Corporate"}, {"TxtCompanyRegNo", "201901000002"}, {"TxtCorporateName", "Niaga Sdn Bhd"},
             {"TxtDepartment", "Finance"}, {"CmbEntityType", "Active NFE"}, {"DtpInceptionDate", New Date(2019, 2, 2)}, {"CmbCorpStatus", "Listed"}, {"CmbCorpIncomeSource", "Business"},
             {"CmbTaxDeclareCPR", "Tax resident of Malaysia and have tax residency with other countries"}}
@@ -211,14 +216,26 @@ Public Class Jobs61ETests
                         wizard.BandedGridView1.FocusedRowHandle = ListedIn(wizard.GridMain, "qFundCode").IndexOf("FUND01")
                         WhenShown(Of FormFundAMLA)(Sub(f)
                                                        NextTo(f, 3)
+                                                       TypeTaxRow(f, Nothing, "GridControl3", "DE", "D1")
+                                                       FinishAmla(f)
+                                                   End Sub)
+                        DoubleClickGrid(wizard.GridMain)
+                        inserted = TaxRowsOf("C0002")
+                        wizard.BandedGridView1.FocusedRowHandle = ListedIn(wizard.GridMain, "qFundCode").IndexOf("FUND01")
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       NextTo(f, 3)
                                                        Press(f, "BtnSearchCPR")
                                                        shown = ListedIn(Find(Of GridControl)(f, "GridControl3"), "TIN")
+                                                       TypeTaxRow(f, Nothing, "GridControl3", "GB", "G2")
+                                                       FinishAmla(f)
                                                    End Sub)
                         DoubleClickGrid(wizard.GridMain)
                     End Sub)
             Assert.Contains("New Fund AMLA Added.", Messages)
             Assert.Equal({"JP|J7|N/A"}, stored)
-            Assert.Equal({"J7"}, shown)
+            Assert.Equal({"JP|J7|N/A", "DE|D1|N/A"}, inserted)
+            Assert.Equal({"J7", "D1"}, shown)
+            Assert.Equal({"JP|J7|N/A", "DE|D1|N/A", "GB|G2|N/A"}, TaxRowsOf("C0002"))
         Finally
             AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND01")
             AppServer.Store.Delete("aaAAATaxPayerSdf", "qClientCode", "C0002")
@@ -227,12 +244,13 @@ Public Class Jobs61ETests
 
     ' Fund AMLA, New of a corporate client with a control person (a Passive NFE): saved with no tax grid's
     ' Search pressed, with the control person's details; its Edit saves a change of the mobile, and a tax
-    ' row typed on the control person's page after its Search is stored once.
+    ' row typed on the control person's page after its Search is stored once; a later Edit's row added by
+    ' the Insert key on the corporate page before Search is stored once beside it.
     <Fact>
     Public Sub FundAmlaSavesACorporateClientWithAControlPerson()
         SignIn()
         Dim oUC As New UC_SDF
-        Dim saved As String = Nothing, changed As String = Nothing
+        Dim saved As String = Nothing, changed As String = Nothing, typed As String() = Nothing
         Dim corporate As New Dictionary(Of String, Object) From {{"CmbClientType", "Corporate"}, {"TxtCompanyRegNo", "201901000001"}, {"TxtCorporateName", "Contoh Sdn Bhd"},
             {"TxtDepartment", "Finance"}, {"CmbEntityType", "Passive NFE"}, {"DtpInceptionDate", New Date(2019, 1, 1)}, {"CmbCorpStatus", "Unlisted"}, {"CmbCorpIncomeSource", "Business"},
             {"CmbTaxDeclareCPR", "Tax resident of Malaysia and do not have tax residency with other countries"}}
@@ -264,12 +282,22 @@ Public Class Jobs61ETests
                                                    End Sub)
                         DoubleClickGrid(wizard.GridMain)
                         changed = amla()
+                        typed = TaxRowsOf("C0001")
+                        wizard.BandedGridView1.FocusedRowHandle = ListedIn(wizard.GridMain, "qFundCode").IndexOf("FUND02")
+                        WhenShown(Of FormFundAMLA)(Sub(f)
+                                                       Find(Of ComboBoxEdit)(f, "CmbTaxDeclareCPR").SelectedIndex = 1
+                                                       NextTo(f, 3)
+                                                       TypeTaxRow(f, Nothing, "GridControl3", "DE", "D1")
+                                                       FinishAmla(f)
+                                                   End Sub)
+                        DoubleClickGrid(wizard.GridMain)
                     End Sub)
             Assert.Contains("New Fund AMLA Added.", Messages)
             Assert.Equal("C0001|Contoh Sdn Bhd|Passive NFE|Wong|012-3|MNT|MNT", saved)
             Assert.Contains("AMLA's Changes Saved.", Messages)
             Assert.Equal("C0001|Contoh Sdn Bhd|Passive NFE|Wong|012-9|MNT|NMT", changed)
-            Assert.Equal({"SG|T9|N/A"}, TaxRowsOf("C0001"))
+            Assert.Equal({"SG|T9|N/A"}, typed)
+            Assert.Equal({"SG|T9|N/A", "DE|D1|N/A"}, TaxRowsOf("C0001"))
         Finally
             AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND02")
             AppServer.Store.Delete("aaAAATaxPayerSdf", "qClientCode", "C0001")
