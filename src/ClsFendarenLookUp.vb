@@ -25,11 +25,11 @@ Public Class ClsFendarenLookUp
                 sender.ShowPopup()
             ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
                 Try
-                    ' Errors from ComboAdd are swallowed here and never reach the outer handler.
+                    ' Errors from ComboAdd are passed to the presentation policy handler here.
                     owner.ComboAdd(sender, e)
 
                 Catch ex As Exception
-
+                    If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
 
                 End Try
             End If
