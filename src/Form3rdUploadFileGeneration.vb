@@ -229,7 +229,8 @@ Public Class Form3rdUploadFileGeneration
 
         For i As Integer = 0 To ar_SqlParam.Length - 1
             sParamName = ar_SqlParam(i).ParameterName
-            sSQL = sSQL.Replace(sParamName, "'" & Replace(CStr(IIf(ar_sType(i) Like "DATEPICKER", Format(ar_SqlParam(i).Value, "yyyy-MMM-dd"), ar_SqlParam(i).Value)), "'", "''") & "'")
+            Dim sParamVal As String = "'" & Replace(CStr(IIf(ar_sType(i) Like "DATEPICKER", Format(ar_SqlParam(i).Value, "yyyy-MMM-dd"), ar_SqlParam(i).Value)), "'", "''") & "'"
+            sSQL = System.Text.RegularExpressions.Regex.Replace(sSQL, System.Text.RegularExpressions.Regex.Escape(sParamName) & "(?![\w@#$])", Function(m As System.Text.RegularExpressions.Match) sParamVal)
             If iColSize >= 0 Then
                 For j As Integer = 0 To iColSize
                     If sParamName = ar_sColCaption(j) Then
@@ -471,7 +472,9 @@ Public Class Form3rdUploadFileGeneration
                 strWri = IO.File.CreateText(sFileTxt)
                 For i = 0 To r_DT.DefaultView.Table.Rows.Count - 1
                     For j = 0 To r_DT.DefaultView.Table.Columns.Count - 1
-                        strWri.Write(r_DT.DefaultView(i)(j).ToString)
+                        Dim sCell As String = r_DT.DefaultView(i)(j).ToString
+                        If Trim(sFileFormat) Like "CSV" AndAlso sCell.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) > -1 Then sCell = """" & sCell.Replace("""", """""") & """"
+                        strWri.Write(sCell)
                         If Trim(sFileFormat) Like "CSV" Then
                             If j < r_DT.DefaultView.Table.Columns.Count - 1 Then strWri.Write(",")
                         Else
