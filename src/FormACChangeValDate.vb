@@ -194,7 +194,7 @@ Public Class FormACChangeValDate
                 ' When the service returns False, no message is shown and the form keeps its
                 ' current state.
                 If FendarenServices.AssetClassPricingService.ChangeTrnNStgyValDate(ArrTemp, dtpCurrValDate.EditValue, dtpNewValDate.EditValue, sSelectBy) Then
-                    MessageBox.Show(sSelectBy, MYLanguage.Str_UpdateDone, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(MYLanguage.Str_UpdateDone, MYLanguage.Str_Successful, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Initialize()
                 End If
             End If
