@@ -172,8 +172,12 @@ Public Class FormACFundPoolAssigned
                             NewDTPoolID.KeyInBy = SecurityManager.CurrentUser.U_ID
                             DTPoolID.Rows.Add(NewDTPoolID)
                             FendarenServices.AssetClassPricingService.AssignFundToPool(DTPoolID, sError)
-                            MessageBox.Show(MYLanguage.Str_NewUPoolIDAdded, MYLanguage.Str_Added, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                            Me.Close()
+                            If Not String.IsNullOrEmpty(sError) Then
+                                MessageBox.Show(sError, MYLanguage.Hdr_Save, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Else
+                                MessageBox.Show(MYLanguage.Str_NewUPoolIDAdded, MYLanguage.Str_Added, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                Me.Close()
+                            End If
                         End If
                     Else
                         ' The edit path writes into the row fetched in Load, so that lookup must
@@ -189,8 +193,12 @@ Public Class FormACFundPoolAssigned
                         DTPoolID.Item(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                         DTPoolID.Item(0).KeyInBy = SecurityManager.CurrentUser.U_ID
                         FendarenServices.AssetClassPricingService.AssignFundToPool(DTPoolID, sError)
-                        MessageBox.Show(MYLanguage.Str_UPoolIDChangesSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        Me.Close()
+                        If Not String.IsNullOrEmpty(sError) Then
+                            MessageBox.Show(sError, MYLanguage.Hdr_Save, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Else
+                            MessageBox.Show(MYLanguage.Str_UPoolIDChangesSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            Me.Close()
+                        End If
                     End If
                 End If
             End If
