@@ -182,8 +182,8 @@ Public Class FormACPricingRecord
         DTNew = FendarenServices.AssetClassPricingService.GetACPricingTrn(suFundCode, dtValDate, "%%")
         DTPrev = FendarenServices.AssetClassPricingService.GetACPricingTrn(suFundCode, dtLastValDate, "%%")
 
-        ' Only the first row of each table is used. DTPrev must also hold a row, because DTPrev(0)
-        ' is read here without a check.
+        ' Only the first row of each table is used. If DTPrev holds no row, the price change and
+        ' the gauge are left as they are.
         If DTNew.Rows.Count > 0 Then
             ' PubPriceRnding is the number of decimals. For example, 1.23456 with a value of 4
             ' shows as 1.2346.
@@ -200,29 +200,31 @@ Public Class FormACPricingRecord
             lblNewCapital.Text = FormatNumber(DTNew(0).Item("NewCapital"), 2)
             lblNewUnits.Text = FormatNumber(DTNew(0).Item("NewUnits"), 2)
 
-            ' The change is rounded before it is stored. For example, a new price of 1.2500 and a
-            ' previous price of 1.2000 give 0.05 and 0.05 / 1.2 * 100 = 4.17 %.
-            Dim dPriceChange As Double = FormatNumber(DTNew(0).Item("BuyPrice") - DTPrev(0)("BuyPrice"), DTNew(0)("PubPriceRnding"))
-            Dim dPerChange As Double = FormatNumber(((DTNew(0).Item("BuyPrice") - DTPrev(0)("BuyPrice")) / DTPrev(0)("BuyPrice")) * 100, 2)
-            lblPriceChange.Text = dPriceChange
-            lblPerChange.Text = dPerChange & " %"
+            If DTPrev.Rows.Count > 0 Then
+                ' The change is rounded before it is stored. For example, a new price of 1.2500 and a
+                ' previous price of 1.2000 give 0.05 and 0.05 / 1.2 * 100 = 4.17 %.
+                Dim dPriceChange As Double = FormatNumber(DTNew(0).Item("BuyPrice") - DTPrev(0)("BuyPrice"), DTNew(0)("PubPriceRnding"))
+                Dim dPerChange As Double = FormatNumber(((DTNew(0).Item("BuyPrice") - DTPrev(0)("BuyPrice")) / DTPrev(0)("BuyPrice")) * 100, 2)
+                lblPriceChange.Text = dPriceChange
+                lblPerChange.Text = dPerChange & " %"
 
-            ' The colour follows the rounded change, so a fall smaller than the rounding shows in
-            ' black.
-            If dPriceChange >= 0 Then
-                lblPriceChange.ForeColor = Color.Black
-                lblPerChange.ForeColor = Color.Black
-            Else
-                lblPriceChange.ForeColor = Color.Red
-                lblPerChange.ForeColor = Color.Red
-            End If
+                ' The colour follows the rounded change, so a fall smaller than the rounding shows in
+                ' black.
+                If dPriceChange >= 0 Then
+                    lblPriceChange.ForeColor = Color.Black
+                    lblPerChange.ForeColor = Color.Black
+                Else
+                    lblPriceChange.ForeColor = Color.Red
+                    lblPerChange.ForeColor = Color.Red
+                End If
 
-            ' This compares the unrounded prices, so for a tiny fall the gauge can show state 1
-            ' while the labels stay black. State 0 is used for a rise or no change.
-            If DTNew(0).Item("BuyPrice") >= DTPrev(0).Item("BuyPrice") Then
-                StateIndicatorComponent1.StateIndex = 0
-            Else
-                StateIndicatorComponent1.StateIndex = 1
+                ' This compares the unrounded prices, so for a tiny fall the gauge can show state 1
+                ' while the labels stay black. State 0 is used for a rise or no change.
+                If DTNew(0).Item("BuyPrice") >= DTPrev(0).Item("BuyPrice") Then
+                    StateIndicatorComponent1.StateIndex = 0
+                Else
+                    StateIndicatorComponent1.StateIndex = 1
+                End If
             End If
             ' Any flag other than N or T leaves the status blank, as Initialize set it.
             If DTNew(0).Item("CloseFlag") = "N" Then
@@ -316,8 +318,10 @@ Public Class FormACPricingRecord
                         DR(sCol(0)) = stemp1(i)
                         ' Fees are shown negated. Variance is the new value minus the previous
                         ' one, also negated. For example, fees of 100 and then 120 show as -100,
-                        ' -120 and -20.
-                        If stemp2(i) = "MgtFee" Or stemp2(i) = "TrusteeFee" Then
+                        ' -120 and -20. Without a previous record only the new value is shown.
+                        If v_DTPrev.Rows.Count = 0 Then
+                            DR(sCol(2)) = If(stemp2(i) = "MgtFee" Or stemp2(i) = "TrusteeFee", -v_DTNew(0)(stemp2(i)), v_DTNew(0)(stemp2(i)))
+                        ElseIf stemp2(i) = "MgtFee" Or stemp2(i) = "TrusteeFee" Then
                             DR(sCol(1)) = -v_DTPrev(0)(stemp2(i))
                             DR(sCol(2)) = -v_DTNew(0)(stemp2(i))
                             DR(sCol(3)) = -(v_DTNew(0)(stemp2(i)) - v_DTPrev(0)(stemp2(i)))
@@ -349,8 +353,11 @@ Public Class FormACPricingRecord
                     For i As Integer = 0 To iCntMemA - 1
                         DR = v_DT.NewRow
                         DR(sCol(0)) = stemp1(i)
-                        ' The patterns match MgtFeeCF and TrusteeFeeCF.
-                        If stemp2(i) Like "MgtFee*" Or stemp2(i) Like "TrusteeFee*" Then
+                        ' The patterns match MgtFeeCF and TrusteeFeeCF. Without a previous record
+                        ' only the new value is shown.
+                        If v_DTPrev.Rows.Count = 0 Then
+                            DR(sCol(2)) = If(stemp2(i) Like "MgtFee*" Or stemp2(i) Like "TrusteeFee*", -v_DTNew(0)(stemp2(i)), v_DTNew(0)(stemp2(i)))
+                        ElseIf stemp2(i) Like "MgtFee*" Or stemp2(i) Like "TrusteeFee*" Then
                             DR(sCol(1)) = -v_DTPrev(0)(stemp3(i))
                             DR(sCol(2)) = -v_DTNew(0)(stemp2(i))
                             DR(sCol(3)) = -(v_DTNew(0)(stemp2(i)) - v_DTPrev(0)(stemp3(i)))
