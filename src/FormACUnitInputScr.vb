@@ -129,7 +129,7 @@ Public Class FormACUnitInputScr
             Select Case UCase(v_ObjCmb.Name)
                 Case "CMBPOOLID"
                     Dim m_DtPoolID As New DataTable
-                    m_DtPoolID = FendarenServices.AssetClassPricingService.GetPoolID("%%")
+                    m_DtPoolID = FendarenServices.AssetClassPricingService.GetPoolID("%" & v_sKey & "%")
 
                     ' The three pipe lists pair by position: qPoolID is captioned Str_PoolID at
                     ' width 100, PoolIDName is captioned Str_PoolIDName at width 250.
