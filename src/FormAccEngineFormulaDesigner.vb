@@ -80,12 +80,12 @@ Public Class FormAccEngineFormulaDesigner
                 ' For example, fields {"@A","@B"} and formula "@A*2" give "@A".
                 For i = 0 To arrFields.Count - 1
                     If Not arrFields(i) Is Nothing Or arrFields(i) <> "" Then
-                        If sFormula.Contains(arrFields(i)) Then
+                        If FormulaHasField(sFormula, arrFields(i)) Then
                             ' In VB, a Nothing string also equals "".
                             If sFields = "" Then
                                 sFields = arrFields(i)
                             Else
-                                If Not sFields.Contains(arrFields(i)) Then
+                                If Not sFields.Split("|"c).Contains(arrFields(i)) Then
                                     sFields = sFields + "|" + arrFields(i)
                                 End If
 
@@ -103,6 +103,11 @@ Public Class FormAccEngineFormulaDesigner
             End If
         End Try
     End Sub
+
+    Private Function FormulaHasField(ByVal sText As String, ByVal sField As String) As Boolean
+        If String.IsNullOrEmpty(sField) Then Return False
+        Return System.Text.RegularExpressions.Regex.IsMatch(sText, "(?<![\w@])" & System.Text.RegularExpressions.Regex.Escape(sField) & "(?!\w)")
+    End Function
 
     Public Function GrabFormula() As String
         Try
