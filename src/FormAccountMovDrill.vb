@@ -128,6 +128,11 @@ Public Class FormAccountMovDrill
         pcl.Margins.Left = 1
         pcl.Margins.Right = 1
         pcl.ShowPreview()
+        Dim ps As DevExpress.XtraPrinting.PrintingSystem = CType(pcl.PrintingSystem, DevExpress.XtraPrinting.PrintingSystem)
+        AddHandler ps.PreviewFormEx.FormClosed, Sub(s As Object, args As FormClosedEventArgs)
+                                                    pcl.Dispose()
+                                                    ps.Dispose()
+                                                End Sub
     End Sub
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click

@@ -101,7 +101,8 @@ Namespace DevExpress.XtraPrinting
             End Using
         End Sub
 
-        Public Sub Preview(rows As List(Of String()), modal As Boolean)
+        ''' <summary>Shows the rows in a preview window and returns that window.</summary>
+        Public Function Preview(rows As List(Of String()), modal As Boolean) As Form
             Dim f As New Form() With {.Text = "Print Preview", .Width = 900, .Height = 600, .StartPosition = FormStartPosition.CenterScreen}
             Dim g As New DataGridView() With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False}
             Dim cols As Integer = Math.Max(1, If(rows.Count = 0, 1, rows.Max(Function(r) r.Length)))
@@ -113,7 +114,8 @@ Namespace DevExpress.XtraPrinting
             Next
             f.Controls.Add(g)
             If modal Then f.ShowDialog() Else f.Show()
-        End Sub
+            Return f
+        End Function
 
     End Module
 End Namespace

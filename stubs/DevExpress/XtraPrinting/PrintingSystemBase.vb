@@ -54,14 +54,17 @@ Namespace DevExpress.XtraPrinting
             PrintOutput.WriteSheet(fileName, Rows, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
         End Sub
 
+        ''' <summary>The preview window last shown for this printing system.</summary>
+        Friend Property PreviewForm As System.Windows.Forms.Form
+
         Public Sub ShowPreview()
             EnsureRows()
-            PrintOutput.Preview(Rows, False)
+            PreviewForm = PrintOutput.Preview(Rows, False)
         End Sub
 
         Public Sub ShowPreviewDialog()
             EnsureRows()
-            PrintOutput.Preview(Rows, True)
+            PreviewForm = PrintOutput.Preview(Rows, True)
         End Sub
     End Class
 End Namespace
