@@ -307,9 +307,12 @@ Public Class FormAdHocBenchmarkProcess
             End If
             appXL.Workbooks.Close()
             appXL.Quit()
+            appXL = Nothing
         Finally
-            appXL.Workbooks.Close()
-            appXL.Quit()
+            If appXL IsNot Nothing Then
+                appXL.Workbooks.Close()
+                appXL.Quit()
+            End If
         End Try
     End Sub
     Private Function ColumnIndexToColumnLetter(ByVal colIndex As Integer) As String
@@ -527,11 +530,11 @@ Public Class FormAdHocBenchmarkProcess
 
     Private Sub gvIndex_ValidatingEditor(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles gvIndex.ValidatingEditor
         Dim intCount As Integer = 0
-        ' Rejects an edited date that equals a Dates value in another grid row. The last row is
-        ' left out of the comparison.
+        ' Rejects an edited date that equals a Dates value in another grid row. The focused row
+        ' itself is left out of the comparison.
         If gvIndex.FocusedColumn.FieldName = "Dates" Then
-            For intLoop As Integer = 0 To gvIndex.RowCount - 2
-                If gvIndex.GetRowCellValue(intLoop, "Dates") = e.Value Then
+            For intLoop As Integer = 0 To gvIndex.RowCount - 1
+                If intLoop <> gvIndex.FocusedRowHandle AndAlso gvIndex.GetRowCellValue(intLoop, "Dates") = e.Value Then
                     intCount = intCount + 1
                 End If
             Next
