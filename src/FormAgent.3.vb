@@ -175,6 +175,7 @@ Partial Public Class FormAgent
                         ' close. Anything added there shows up on the next open of the list.
                         Dim CmdCom As FormRAGAgentCommCatSDF = New FormRAGAgentCommCatSDF
                         CmdCom.ShowDialog()
+                        CmdCom.Dispose()
 
                     Case "CmbBankAccount", "CmbBankAccount1"
                         Call ShowNewRecord("I_AgentBankAccountSdf")
@@ -192,16 +193,19 @@ Partial Public Class FormAgent
                         Dim Frm As New FormRAGAgentAttributeSdf
                         Frm.SetAttriCode("AgentStatus")
                         Frm.ShowDialog()
+                        Frm.Dispose()
                     Case "cmbPaymentFlag"
                         Dim frm As New FormRAGAgentAttributeSdf
                         frm.SetAttriCode("AgtPaymentFlag")
                         frm.ShowDialog()
+                        frm.Dispose()
                     Case "cmbBranchCode"
                         Call ShowNewRecord("I_AgentAgencyBranchSdf")
                     Case "cmbReferralType"
                         Dim Frm As New FormRAGAgentAttributeSdf
                         Frm.SetAttriCode("AGReferralType")
                         Frm.ShowDialog()
+                        Frm.Dispose()
                     Case "CmbAgentGroup"
                         Call ShowNewRecord("I_AgentGroupSdf")
                     ' Main and mailing address combos share the same city, state and country setup
