@@ -39,6 +39,7 @@ Public Class FormAmlaRelatedParties
     Private _rpType As String
     Private _fullName As String
     Private _isNewRecord As Boolean
+    Private _loadFailed As Boolean
 
     ''' <summary>
     ''' Starts as an empty table. In new mode the saved table therefore holds only the added row. In
@@ -81,12 +82,19 @@ Public Class FormAmlaRelatedParties
 
             Else
                 MessageBox.Show("Record not found.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.Close()
+                _loadFailed = True
             End If
 
         Catch ex As Exception
             MessageBox.Show("Error loading record: " & ex.Message, "Load Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            _loadFailed = True
         End Try
+    End Sub
+
+    Private Sub FormAmlaRelatedParties_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If _loadFailed Then
+            Me.Close()
+        End If
     End Sub
 
     Private Sub comboControl_ButtonPressed(sender As Object, e As Controls.ButtonPressedEventArgs)
@@ -153,7 +161,7 @@ Public Class FormAmlaRelatedParties
                 DT(0).ShareHeld = IIf(txtShareHeld.EditValue Is Nothing, 0, txtShareHeld.EditValue)
 
             Else
-                Dim DR As aaAAAAmlaRelatedPartiesRow = DT.NewaaAAAAmlaRelatedPartiesRow()
+                Dim DR As aaAAAAmlaRelatedPartiesRow = If(DT.Rows.Count > 0, DT(0), DT.NewaaAAAAmlaRelatedPartiesRow())
 
                 DR.Principal = _principal
                 DR.RpType = _rpType
@@ -165,7 +173,9 @@ Public Class FormAmlaRelatedParties
                 DR.EffectiveDate = IIf(dtEffectiveDate.EditValue Is Nothing, "1-1-1900", dtEffectiveDate.EditValue)
                 DR.ShareHeld = IIf(txtShareHeld.EditValue Is Nothing, 0, txtShareHeld.EditValue)
 
-                DT.Rows.Add(DR)
+                If DT.Rows.Count = 0 Then
+                    DT.Rows.Add(DR)
+                End If
             End If
 
             FendarenServiceRef.FendarenServices.CALSAVOTranService.UpdateAmlaRelatedParties(DT)
