@@ -120,7 +120,7 @@ Public Class FormBNDCshFlow
                     ' Pending rows are keyed by date and stock code, the same pair
                     ' FindByHistoryDateqStockCode looks up, so a second row with that pair is
                     ' refused here.
-                    If (CmbStockCode.Text = DTRate(i).qStockCode) And (dtpHistDate.DateTime = DTRate(i).HistoryDate) Then
+                    If (CmbStockCode.Text = DTRate(i).qStockCode) And (dtpHistDate.DateTime.Date = DTRate(i).HistoryDate) Then
                         MsgBox("Duplicated entry, please select another Stock Code or Start Date.")
                         Exit Sub
                     End If
@@ -188,6 +188,7 @@ Public Class FormBNDCshFlow
             GCCashflowRate.DataSource = DTRate
             GridView.BestFitColumns()
         Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
     End Sub
