@@ -204,6 +204,8 @@ Public Class FormBNDInflationIndex
                 MessageBox.Show(MYLanguage.Str_ScriptListSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 gcIndex.DataSource = Nothing
                 CmbIndexType.EditValue = Nothing
+                DTInflationIndex.AcceptChanges()
+                BtnSave.Enabled = False
 
                 dtpStartDate.DateTime = dtBoBizDate
                 dtpEndDate.DateTime = dtBoBizDate
