@@ -240,8 +240,8 @@ Public Class FormBPAMBndRatingSetting
                 ctrl.Name = "Ctrl" & SD.Item(n).S_Name
                 tp.Controls.Add(ctrl)
 
-                dy = 2
-                ' Each row advances y by 27 (25 plus dy, which is fixed at 2 just above). From y =
+                If Not TypeOf ctrl Is DevExpress.XtraEditors.MemoEdit Then dy = 2
+                ' Each row advances y by 25 plus dy, which is 2 except for a text area. From y =
                 ' 30 the next row starts at 57.
                 SetValue(tp.Tag, 1, GetValue(tp.Tag.ToString, 1) + 25 + dy)
 
@@ -342,10 +342,12 @@ Public Class FormBPAMBndRatingSetting
                         End If
                     End If
 
+                    scope.Complete()
                     SaveSetting = True
                 Catch ex As Exception
                     SaveSetting = False
                     scope.Dispose()
+                    Throw
                 End Try
             End Using
         Catch ex As Exception
