@@ -41,8 +41,9 @@ Public Class FormBPAMBondRating
 
     Private Sub BtnPathSetting_Click(sender As Object, e As EventArgs) Handles BtnPathSetting.Click
         Try
-            Dim PathSetting As New FormBPAMBndRatingSetting
-            PathSetting.ShowDialog()
+            Using PathSetting As New FormBPAMBndRatingSetting
+                PathSetting.ShowDialog()
+            End Using
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
                 Throw
