@@ -190,6 +190,7 @@ Partial Class FormBankAccount2
         Me.cmbBankFlag.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
         Me.cmbBankFlag.Size = New System.Drawing.Size(339, 40)
         Me.cmbBankFlag.TabIndex = 108
+        ConditionValidationRule5.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
         ConditionValidationRule5.ErrorText = "This value is not empty"
         Me.dvpBankAcc.SetValidationRule(Me.cmbBankFlag, ConditionValidationRule5)
         '
