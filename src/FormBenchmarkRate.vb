@@ -287,7 +287,7 @@ Public Class FormBenchmarkRate
                 Continue For
             End If
 
-            If DTBenchmarkRate.Item(i).qDate < dtpStartDate.DateTime Or DTBenchmarkRate.Item(i).qDate > dtpEndDate.DateTime Then
+            If DTBenchmarkRate.Item(i).qDate < dtpStartDate.DateTime.Date Or DTBenchmarkRate.Item(i).qDate > dtpEndDate.DateTime Then
                 DTBenchmarkCodeOldRate = SDFRateRefService.GetSelectedBenchmarkRate(DTBenchmarkRate.Item(i).qBenchmarkCode, DTBenchmarkRate.Item(i).qDate, DTBenchmarkRate.Item(i).qDate)
 
                 If DTBenchmarkCodeOldRate.Rows.Count > 0 Then
@@ -305,7 +305,7 @@ Public Class FormBenchmarkRate
                     If DTBenchmarkRate.Item(i).RowState = DataRowState.Deleted Then
                         Continue For
                     End If
-                    If DTBenchmarkRate.Item(i).qDate < dtpStartDate.DateTime Or DTBenchmarkRate.Item(i).qDate > dtpEndDate.DateTime Then
+                    If DTBenchmarkRate.Item(i).qDate < dtpStartDate.DateTime.Date Or DTBenchmarkRate.Item(i).qDate > dtpEndDate.DateTime Then
                         DTBenchmarkCodeOldRate = SDFRateRefService.GetSelectedBenchmarkRate(DTBenchmarkRate.Item(i).qBenchmarkCode, DTBenchmarkRate.Item(i).qDate, DTBenchmarkRate.Item(i).qDate)
                         If DTBenchmarkCodeOldRate.Rows.Count > 0 Then
                             SDFRateRefService.DeleteBenchmarkRate(DTBenchmarkRate.Item(i).qBenchmarkCode, DTBenchmarkRate.Item(i).qDate)
