@@ -48,8 +48,9 @@ Public Class FormBlackRockAladdin
 
     Private Sub BtnMapStock_Click(sender As Object, e As EventArgs) Handles BtnMapStock.Click
         Try
-            Dim FrmMapStockList As New FormCTMMapStockList
-            FrmMapStockList.ShowDialog()
+            Using FrmMapStockList As New FormCTMMapStockList
+                FrmMapStockList.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
