@@ -193,10 +193,11 @@ Public Class FormBlackRockAladdinSetting
                 ' load and save.
                 aCTL.Name = "Ctrl" & vData(i).S_Name
                 CType(xTab, XtraTabPage).Controls.Add(aCTL)
-                c = 2
-                ' Each row moves y down 25 plus c, which is always 2 here. For example, y goes
-                ' from 10 to 37.
+                c += 2
+                ' Each row moves y down 25 plus c, which is 2 plus any extra memo height. For
+                ' example, y goes from 10 to 37 for a single-line row.
                 SetValue(CType(xTab, XtraTabPage).Tag, 1, GetValue(xTab.Tag.ToString, 1) + 25 + c)
+                c = 0
                 If vData(i).S_PutLineAfter = 1 Then
                     Dim aLab As New Label With {.Width = 500, .Height = 1, .AutoSize = False, .Text = "", .BackColor = Color.Black, .Top = GetValue(xTab.Tag.ToString, 1) - 2, .Left = 5}
                     CType(xTab, XtraTabPage).Controls.Add(aLab)
@@ -281,10 +282,12 @@ Public Class FormBlackRockAladdinSetting
                         End If
                     End If
                     SaveSetting = True
+                    aTrans.Complete()
 
                 Catch ex As Exception
                     SaveSetting = False
                     aTrans.Dispose()
+                    If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then Throw
                 End Try
             End Using
         Catch ex As Exception
