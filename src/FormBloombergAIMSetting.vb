@@ -82,7 +82,7 @@ Public Class FormBloombergAIMSetting
                 dsSetting.Item(i).S_CaptionLine = ConvertDataLanguage(dsSetting.Item(i).S_CaptionLine)
             Next
 
-            Dim Margin As Integer = 0
+            Dim Margin As Integer = 2
 
             Dim newTabPage As Windows.Forms.Label
 
@@ -196,9 +196,9 @@ Public Class FormBloombergAIMSetting
                 newCtrl.Name = "Ctrl" + dsSetting.Item(i).S_Name
 
                 curTabPage.Controls.Add(newCtrl)
-                Margin = 2
                 ' Moves y down one row of 25 plus Margin. Example: y = 10 becomes 37.
                 SetValue(curTabPage.Tag, 1, GetValue(curTabPage.Tag.ToString, 1) + 25 + Margin)
+                Margin = 2
                 If dsSetting.Item(i).S_PutLineAfter = 1 Then
                     Dim newLable As New Windows.Forms.Label
                     newLable.Width = 500
@@ -299,10 +299,12 @@ Public Class FormBloombergAIMSetting
                         End If
 
                     End If
+                    oTran.Complete()
                     SaveSetting = True
                 Catch ex As Exception
-                    ' The exception is swallowed here, so the caller only sees False and the form
+                    ' The error is shown here, then the caller sees False and the form
                     ' stays open.
+                    MessageBox.Show(ex.Message, MYLanguage.Str_Warning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     SaveSetting = False
                     oTran.Dispose()
                 End Try
