@@ -349,6 +349,7 @@ Public Class FormBloombergAIM_FENNODEX
             inputForm.ShowDialog()
             ' GetResult fills both bounds from the dialog.
             inputForm.GetResult(sCAVCDateFrom, sCAVCDateTo)
+            inputForm.Dispose()
             ' Only the start date is tested. An empty start, as left by a dialog closed without
             ' input, skips the export with no message. The end date is passed on as returned.
             If sCAVCDateFrom.Length > 0 Then
@@ -384,6 +385,7 @@ Public Class FormBloombergAIM_FENNODEX
         Try
             Dim frm As New FormBloombergAIM_FENNODEX_ImportException
             frm.ShowDialog()
+            frm.Dispose()
             Initial()
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
