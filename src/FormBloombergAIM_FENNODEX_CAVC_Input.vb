@@ -72,8 +72,8 @@ Public Class FormBloombergAIM_FENNODEX_CAVC_Input
         Try
             ' Only the fund group has a not-blank rule, so a blank stock code still passes.
             If DvpSave.Validate Then
-                m_sFundGrp = CmbFundGroup.SelectedText
-                m_sStockCode = CmbStockCode.SelectedText
+                m_sFundGrp = CmbFundGroup.Text
+                m_sStockCode = CmbStockCode.Text
                 Me.Close()
             End If
         Catch ex As Exception
