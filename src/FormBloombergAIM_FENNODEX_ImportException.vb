@@ -81,6 +81,7 @@ Public Class FormBloombergAIM_FENNODEX_ImportException
             End If
 
         Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
