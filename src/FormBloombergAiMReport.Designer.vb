@@ -182,7 +182,7 @@ Partial Class FormBloombergAIMReport
         'GvColUploadTime
         '
         Me.GvColUploadTime.Caption = "UploadTime"
-        Me.GvColUploadTime.DisplayFormat.FormatString = "dd-MMM-yyyy hh:mm:ss"
+        Me.GvColUploadTime.DisplayFormat.FormatString = "dd-MMM-yyyy HH:mm:ss"
         Me.GvColUploadTime.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GvColUploadTime.FieldName = "UploadTime"
         Me.GvColUploadTime.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.Value
