@@ -38,8 +38,9 @@ Public Class FormBufferSetting
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim ofrm = New FormBufferEditing
-            ofrm.ShowDialog()
+            Using ofrm = New FormBufferEditing
+                ofrm.ShowDialog()
+            End Using
             ' Reloads whether or not the dialog saved, as its result is not checked.
             FillGrid()
         Catch ex As Exception
@@ -53,9 +54,10 @@ Public Class FormBufferSetting
         Try
             ' A negative handle means no data row is focused, so nothing is opened.
             If GridUC1._GridView.FocusedRowHandle >= 0 Then
-                Dim ofrm = New FormBufferEditing
-                ofrm.SetExtCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qFundCode")))
-                ofrm.ShowDialog()
+                Using ofrm = New FormBufferEditing
+                    ofrm.SetExtCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qFundCode")))
+                    ofrm.ShowDialog()
+                End Using
                 FillGrid()
             End If
         Catch ex As Exception
