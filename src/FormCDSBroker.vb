@@ -178,6 +178,7 @@ Public Class FormCDSBroker
                 If m_strAccNo = "" Then
 
                     'key in function
+                    DTCDSBroker.Clear()
                     DR = DTCDSBroker.NewaaAAACDSBrokerSdfRow
                     DR.qCDSAcc = Me.CMBCDSAcc.EditValue.ToString
                     DR.qCPCode = Me.CMBCounterPartyCode.EditValue.ToString
