@@ -40,11 +40,12 @@ Public Class FormCTMMapFundList
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim frml As New FormCTMMapFundSDF
-            ' An empty external code opens the dialog for a new mapping. The source type comes
-            ' from SetSourceType, so that must be called before the form is used.
-            frml.SetCode("", m_sSourceType)
-            frml.ShowDialog()
+            Using frml As New FormCTMMapFundSDF
+                ' An empty external code opens the dialog for a new mapping. The source type comes
+                ' from SetSourceType, so that must be called before the form is used.
+                frml.SetCode("", m_sSourceType)
+                frml.ShowDialog()
+            End Using
             ' Refreshes whether or not the dialog saved anything.
             FillGrid()
         Catch ex As Exception
@@ -55,9 +56,10 @@ Public Class FormCTMMapFundList
     Private Sub GridUC1__EditRecord() Handles GridUC1._EditRecord
         Try
             If GridUC1._GridView.FocusedRowHandle < 0 Then Exit Sub 'no row doubleclick
-            Dim frml As New FormCTMMapFundSDF
-            frml.SetCode(GridUC1._GridView.GetFocusedRowCellValue("qExtCode"), GridUC1._GridView.GetFocusedRowCellValue("SourceType"))
-            frml.ShowDialog()
+            Using frml As New FormCTMMapFundSDF
+                frml.SetCode(GridUC1._GridView.GetFocusedRowCellValue("qExtCode"), GridUC1._GridView.GetFocusedRowCellValue("SourceType"))
+                frml.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
