@@ -136,7 +136,7 @@ Public Class FormCTMMapFundSDF
             Dim l_Dt As RS_MatchingEngine.DsProGenFo.FoCTMMapFundPdfDataTable
             ' The provider is in manual mode, so the three not-blank rules are checked only here.
             If dvpSave.Validate() Then
-                l_Dt = FendarenServices.MatchingEngineService.GetFoCTMMapFundPdfBySourceType_ExtCode(m_sSourceType, TxtExtCode.Text)
+                l_Dt = FendarenServices.MatchingEngineService.GetFoCTMMapFundPdfBySourceType_ExtCode(TxtSourceType.Text, TxtExtCode.Text)
                 ' An existing row is changed in place, or else a new row is added. A single update
                 ' call then sends either one.
                 If l_Dt.Rows.Count > 0 Then
