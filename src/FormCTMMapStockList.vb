@@ -50,8 +50,9 @@ Public Class FormCTMMapStockList
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim myForm As New FormCTMMapStockSDF
-            myForm.ShowDialog()
+            Using myForm As New FormCTMMapStockSDF
+                myForm.ShowDialog()
+            End Using
             ' The grid reloads whatever way the dialog was closed.
             FillGrid()
         Catch ex As Exception
@@ -64,10 +65,11 @@ Public Class FormCTMMapStockList
     Private Sub GridUC1__EditRecord() Handles GridUC1._EditRecord
         Try
             If GridUC1._GridView.FocusedRowHandle >= 0 Then
-                Dim myForm As New FormCTMMapStockSDF
-                ' The external code is the key the detail form uses to load the mapping it edits.
-                myForm.SetExtCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qExtCode")))
-                myForm.ShowDialog()
+                Using myForm As New FormCTMMapStockSDF
+                    ' The external code is the key the detail form uses to load the mapping it edits.
+                    myForm.SetExtCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qExtCode")))
+                    myForm.ShowDialog()
+                End Using
                 FillGrid()
             End If
         Catch ex As Exception
