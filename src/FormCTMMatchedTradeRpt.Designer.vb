@@ -338,7 +338,7 @@ Partial Class FormCTMMatchedTradeRpt
         'GvColValidatedDate
         '
         Me.GvColValidatedDate.Caption = "Matched Date Time"
-        Me.GvColValidatedDate.DisplayFormat.FormatString = "dd-MMM-yyyy hh:mm:ss"
+        Me.GvColValidatedDate.DisplayFormat.FormatString = "dd-MMM-yyyy HH:mm:ss"
         Me.GvColValidatedDate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GvColValidatedDate.FieldName = "ValidatedDate"
         Me.GvColValidatedDate.Name = "GvColValidatedDate"
