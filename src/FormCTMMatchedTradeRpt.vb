@@ -66,8 +66,8 @@ Public Class FormCTMMatchedTradeRpt
             oSaveFile.ShowDialog()
             ' Cancelling leaves FileName empty, so nothing is exported.
             If oSaveFile.FileName <> "" Then
-                ' Only names containing ".pdf" export as PDF. All others go to XLS.
-                If oSaveFile.FileName.Contains(".pdf") Then
+                ' Only names ending in ".pdf" (any case) export as PDF. All others go to XLS.
+                If oSaveFile.FileName.EndsWith(".pdf", StringComparison.OrdinalIgnoreCase) Then
                     GridViewData.BestFitColumns()
                     GridViewData.ExportToPdf(oSaveFile.FileName)
                 Else
