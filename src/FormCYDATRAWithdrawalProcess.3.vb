@@ -320,6 +320,7 @@ Partial Public Class FormCYDATRAWithdrawalProcess
                 ShowWaitForm(False)
 
             Catch ex As Exception
+                ShowWaitForm(False)
                 ' The exception is rethrown only when the policy asks for it.
                 If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
             End Try
