@@ -199,10 +199,13 @@ Partial Public Class FormCYDATRAWithdrawalProcess
             ' were generated.
             If MessageBox.Show("Are you sure to generate Fee?", "Are you sure to continue?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
                 ShowWaitForm(True)
-                ' The whole table is passed, unselected rows included, together with the batch
-                ' number.
-                FendarenServices.CapitalService.GenWithdrawalFigure(dtCapital, GlobalBatchNum)
-                ShowWaitForm(False)
+                Try
+                    ' The whole table is passed, unselected rows included, together with the batch
+                    ' number.
+                    FendarenServices.CapitalService.GenWithdrawalFigure(dtCapital, GlobalBatchNum)
+                Finally
+                    ShowWaitForm(False)
+                End Try
                 MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
@@ -237,8 +240,11 @@ Partial Public Class FormCYDATRAWithdrawalProcess
                 ShowWaitForm(True)
                 ' The rates are passed in the order bank, counterparty, client, which is not the
                 ' order of the checks above. Keep this order when changing the call.
-                FendarenServices.CapitalService.UploadCYDATRAWithdrawalFinal(dtCapital, ceBankRate.EditValue, ceCounterRate.EditValue, ceClientRate.EditValue, cmbFundCode.EditValue, cmbCounterParty.EditValue)
-                ShowWaitForm(False)
+                Try
+                    FendarenServices.CapitalService.UploadCYDATRAWithdrawalFinal(dtCapital, ceBankRate.EditValue, ceCounterRate.EditValue, ceClientRate.EditValue, cmbFundCode.EditValue, cmbCounterParty.EditValue)
+                Finally
+                    ShowWaitForm(False)
+                End Try
                 MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 ' Unlike fee generation, cancelling the upload leaves the form open.
