@@ -7,7 +7,7 @@ Partial Public Class FormCYDATRAWithdrawalProcess
     ''' </summary>
     Private Sub btnReport_Click(sender As Object, e As EventArgs) Handles btnReport.Click
         Dim outputFile As String = Nothing
-        Dim Excel As New Microsoft.Office.Interop.Excel.Application
+        Dim Excel As Microsoft.Office.Interop.Excel.Application = Nothing
         '////////////////////////Export to Excel function
         Dim dtReport As DataTable
         If dtCapital.Rows.Count > 0 Then
@@ -29,6 +29,7 @@ Partial Public Class FormCYDATRAWithdrawalProcess
                         ' default.
                         Dim objectNothing As Object = System.Reflection.Missing.Value
 
+                        Excel = New Microsoft.Office.Interop.Excel.Application
                         oExcel = Excel
                         ' This must be set before Workbooks.Add to take effect. The workbook
                         ' starts with one sheet, and AddNewSheet adds a second one.
@@ -158,6 +159,7 @@ Partial Public Class FormCYDATRAWithdrawalProcess
                         Excel.Quit()
                         releaseObject(oBook)
                         releaseObject(Excel)
+                        Excel = Nothing
                         MessageBox.Show("Report is successfully saved in " & outputFile, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     End If
@@ -165,7 +167,11 @@ Partial Public Class FormCYDATRAWithdrawalProcess
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
-                releaseObject(Excel)
+                If Excel IsNot Nothing Then
+                    Excel.DisplayAlerts = False
+                    Excel.Quit()
+                    releaseObject(Excel)
+                End If
             End Try
         Else
             MessageBox.Show("No related batch data.", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Stop)
