@@ -20,7 +20,7 @@ Partial Public Class FormCYDATRAWithdrawalProcess
         For iCol As Integer = 0 To v_DT.Columns.Count() - 1
             v_Obj.Cells(v_iHeaderRow, v_iStartCol + iCol).Value = v_DT.Columns(iCol).ColumnName
 
-            sColFormat = GetCharCol((iCol + 1), v_Obj)
+            sColFormat = GetCharCol((v_iStartCol + iCol), v_Obj)
             Select Case UCase(v_DT.Columns(iCol).DataType.Name)
 
                 Case "DATETIME"
@@ -172,10 +172,13 @@ Partial Public Class FormCYDATRAWithdrawalProcess
 
         If MessageBox.Show("Are you sure to APPROVE selected request?", "Are you sure to continue?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
             ShowWaitForm(True)
-            ' The whole table goes to the service, including rows whose Select is False.
-            FendarenServices.CapitalService.WithdrawalApproveReject(dtCapital, "A")
-            LoadGrid(2)
-            ShowWaitForm(False)
+            Try
+                ' The whole table goes to the service, including rows whose Select is False.
+                FendarenServices.CapitalService.WithdrawalApproveReject(dtCapital, "A")
+                LoadGrid(2)
+            Finally
+                ShowWaitForm(False)
+            End Try
             MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' The form closes only after an approval. After a rejection it stays open.
             Me.Close()
@@ -211,9 +214,12 @@ Partial Public Class FormCYDATRAWithdrawalProcess
 
         If MessageBox.Show(sMsg, "Are you sure to continue?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
             ShowWaitForm(True)
-            FendarenServices.CapitalService.WithdrawalApproveReject(dtCapital, "C")
-            LoadGrid(2)
-            ShowWaitForm(False)
+            Try
+                FendarenServices.CapitalService.WithdrawalApproveReject(dtCapital, "C")
+                LoadGrid(2)
+            Finally
+                ShowWaitForm(False)
+            End Try
             MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
