@@ -40,6 +40,7 @@ Public Class FormCashNorrotorMappingCode
         Try
             Dim MySDF As New FormCashNorrotorMapCodeSDF
             MySDF.ShowDialog()
+            MySDF.Dispose()
             ' The grid reloads whatever the dialog returns.
             FillGrid()
         Catch ex As Exception
@@ -55,6 +56,7 @@ Public Class FormCashNorrotorMappingCode
                 Dim MySDF As New FormCashNorrotorMapCodeSDF
                 MySDF.SetExtCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qExtCode")))
                 MySDF.ShowDialog()
+                MySDF.Dispose()
                 FillGrid()
             End If
         Catch ex As Exception
