@@ -4,7 +4,7 @@ Public Class FormChangeLimit
             Dim value As String
             Dim DtData As FendarenServiceRef.RS_RadarPortFolio.DsProGenBo.pGetLimitPercentageDataTable
             ' Any text other than the After string maps to "BC".
-            If cmbCorpEvt.SelectedText = MYLanguage.Str_After Then
+            If cmbCorpEvt.Text = MYLanguage.Str_After Then
                 value = "AC"
             Else
                 value = "BC"
