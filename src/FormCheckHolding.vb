@@ -8,7 +8,7 @@ Public Class FormCheckHolding
             oDT = FendarenServiceRef.FendarenServices.SDFSODEODService.GetCheckHolding(dtpLstValDate.DateTime, dtpValDate.DateTime, cmbFundCode.EditValue)
 
             Me.GridHolding.DataSource = oDT
-            GridView1.OptionsView.ColumnAutoWidth = True
+            GridView1.OptionsView.ColumnAutoWidth = False
             ' Column widths are fitted to the rows just bound, so this must follow the DataSource
             ' assignment.
             GridView1.BestFitColumns()
