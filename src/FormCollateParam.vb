@@ -117,7 +117,8 @@ Public Class FormCollateParam
                 Case "DELETE"
                     'remove Selection Data row
                     Dim iRow As Integer = grdV.FocusedRowHandle
-                    dt.Rows.RemoveAt(iRow)
+                    Dim drDel As DataRow = grdV.GetDataRow(iRow)
+                    If drDel IsNot Nothing Then dt.Rows.Remove(drDel)
                 Case Else
             End Select
 
@@ -184,6 +185,7 @@ Public Class FormCollateParam
 
             ' The form is modal and cmbMailGroup is not reloaded here.
             frmMail.ShowDialog()
+            frmMail.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -344,10 +346,9 @@ Public Class FormCollateParam
                         For row As Integer = 0 To dtSource.Rows.Count - 1
                             For col As Integer = 0 To dtSource.Columns.Count - 1
                                 ' The grid columns are named by QuickDTColumn
-                                ' ("Parameter|Type|Mapping"), so this matches only when
-                                ' Col_Mapping equals the column name "Mapping". Otherwise no
-                                ' mapping values are collected for the tab.
-                                If dtSource.Columns(col).ColumnName = MYLanguage.Col_Mapping Then
+                                ' ("Parameter|Type|Mapping"), so this matches the column
+                                ' name "Mapping" whatever the UI language.
+                                If dtSource.Columns(col).ColumnName = "Mapping" Then
                                     ParamList.Add(dtSource.AsEnumerable.ElementAtOrDefault(row)(col).ToString)
                                 End If
                             Next
@@ -372,7 +373,7 @@ Public Class FormCollateParam
                             ParamList.Clear() 'important to clear paramList after insert
 
                         Else
-
+                            i = i + 1
                             FendarenServiceRef.FendarenServices.RadarReportService.CollateParamUpdateInsert(iTaskID, txtTaskName.Text, sStandardParam, sType,
                                                                                 sSubSearch, sDefValue, sCaption, cmbMailGroup.Text, FendarenServiceRef.SecurityManager.CurrentUser.U_ID, TabPage.Text, sParam, _
                                                                                  i, "New", 0, Nothing)
@@ -439,7 +440,7 @@ Public Class FormCollateParam
                         For i = 0 To dtDetail.Columns.Count - 1
                             Dim colAdd As DevExpress.XtraGrid.Columns.GridColumn
                             colAdd = .Columns.AddVisible(dtDetail.Columns(i).ColumnName, dtDetail.Columns(i).ColumnName)
-                            If colAdd.Caption = MYLanguage.Col_Mapping Then
+                            If colAdd.Caption = "Mapping" Then
                                 colAdd.ColumnEdit = RepMap
                             End If
                         Next
