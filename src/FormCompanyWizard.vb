@@ -413,7 +413,7 @@ Public Class FormCompanyWizard
     ''' </summary>
     Private Function IsValidImage(ByVal filename As String) As Boolean
         Try
-            System.Drawing.Image.FromFile(filename)
+            System.Drawing.Image.FromFile(filename).Dispose()
         Catch ex As OutOfMemoryException
             ' Image.FromFile throws an OutOfMemoryException 
             ' if the file does not have a valid image format or 
@@ -455,8 +455,15 @@ Public Class FormCompanyWizard
             CmbEIClassification.SetMyValue(DTCompany(0).ClassficationCode)
             CmbEITaxType.SetMyValue(DTCompany(0).TaxType)
 
-            ' A missing or unreadable logo throws here. Every field assigned after this point is
-            ' then left unset.
+            ' The second and third address boxes map to the Address1 and Address2 columns
+            ' respectively.
+            txtAddress2.EditValue = DTCompany(0).Address1
+            txtAddress3.EditValue = DTCompany(0).Address2
+            CmbEIState.SetMyValue(DTCompany(0).StateCode.ToString)
+            CmbCountryCode.SetMyValue(DTCompany(0).CountryCode.ToString)
+
+            ' A missing or unreadable logo throws here, so the other fields are loaded before
+            ' it.
             Dim bytes As Byte() = DTCompany(0).CompanyLogo
 
             Dim imgstream As New IO.MemoryStream(bytes)
@@ -465,12 +472,6 @@ Public Class FormCompanyWizard
             ' This marker tells UpdateCompany to keep the stored logo bytes rather than read a
             ' file. It also fills the required logo field.
             btnCompanyLogo.Text = "[Loaded]"
-            ' The second and third address boxes map to the Address1 and Address2 columns
-            ' respectively.
-            txtAddress2.EditValue = DTCompany(0).Address1
-            txtAddress3.EditValue = DTCompany(0).Address2
-            CmbEIState.SetMyValue(DTCompany(0).StateCode.ToString)
-            CmbCountryCode.SetMyValue(DTCompany(0).CountryCode.ToString)
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -563,9 +564,11 @@ Public Class FormCompanyWizard
         Dim sng As Long
         sng = objInfo.Length
         ' Initialize the stream to read the image file.
-        Dim FStream As New FileStream(sPath, FileMode.Open, FileAccess.Read)
-
-        Return (New BinaryReader(FStream)).ReadBytes(CInt(sng))
+        Using FStream As New FileStream(sPath, FileMode.Open, FileAccess.Read)
+            Using reader As New BinaryReader(FStream)
+                Return reader.ReadBytes(CInt(sng))
+            End Using
+        End Using
 
     End Function
 
