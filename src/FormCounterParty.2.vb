@@ -248,6 +248,7 @@ Partial Public Class FormCounterParty
                         Dim objForm As New FormBNDRatingAgency
                         ' Opens as a modal dialog, so the wizard waits until the user closes it.
                         objForm.ShowDialog()
+                        objForm.Dispose()
 
                     Case "CMBCOUNTRY"
                         Call AutoWizard.ShowNewRecord("IaaAAACountrySdf")
@@ -262,6 +263,7 @@ Partial Public Class FormCounterParty
 
                         Dim objIssuerCode As New FormIssuerGroupCode
                         objIssuerCode.ShowDialog()
+                        objIssuerCode.Dispose()
 
                     Case "CMBCPRATINGAGENCY"
                         Call AutoWizard.ShowNewRecord("IaaBndRatingAgencySdf")
