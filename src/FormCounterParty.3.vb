@@ -143,6 +143,7 @@ Partial Public Class FormCounterParty
                         dr3Fundhouse.PaymentType = dtTemp(0).PaymentType
                         dr3Fundhouse.CommRatio = dtTemp(0).CommRatio
                         dr3Fundhouse.CommCalcBasis = dtTemp(0).CommCalcBasis
+                        dr3Fundhouse.UpfrontTaxCalcMethod = dtTemp(0).UpfrontTaxCalcMethod
                         dr3Fundhouse.KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
                         dr3Fundhouse.KeyInBy = SecurityManager.CurrentUser.U_ID
                         dt3Fundhouse.Rows.Add(dr3Fundhouse)
@@ -278,6 +279,7 @@ Partial Public Class FormCounterParty
 
                 Catch ex As Exception
                     transaction.Dispose()
+                    Throw
 
 
                 End Try
