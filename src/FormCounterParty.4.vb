@@ -439,14 +439,21 @@ Partial Public Class FormCounterParty
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
+    Private mbSettingAgentRate As Boolean
+
     Private Sub TxtAgentRate_EditValueChanged(sender As Object, e As EventArgs) Handles txtAgentRate.EditValueChanged
         Try
             ' Rates above 1 are taken as percentages and turned into fractions, so 5 becomes 0.05.
-            ' Writing Text raises this event again, and a value of 1 or less leaves it unchanged.
+            ' Writing Text raises this event again, and that nested call is skipped.
             ' Empty or non-numeric text makes CDbl throw, and the exception goes to the
             ' presentation policy.
-            If CDbl(txtAgentRate.Text) > 1 Then
-                txtAgentRate.Text = CDbl(txtAgentRate.Text) / 100
+            If Not mbSettingAgentRate AndAlso CDbl(txtAgentRate.Text) > 1 Then
+                mbSettingAgentRate = True
+                Try
+                    txtAgentRate.Text = CDbl(txtAgentRate.Text) / 100
+                Finally
+                    mbSettingAgentRate = False
+                End Try
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
