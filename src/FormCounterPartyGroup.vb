@@ -51,10 +51,10 @@ Public Class FormCounterPartyGroup
 
             ' The group code is the key that links member rows to the group, so it is captured
             ' before the members are rebuilt.
-            CPGroupID = TxtGroup.Text
+            Dim GroupCode As String = TxtGroup.Text
 
             Dim tmpdsFoCshCPGroupPdf As New dsSDFCash.FoCshCPGroupPdfDataTable
-            tmpdsFoCshCPGroupPdf = FendarenServices.SDFCashService.GetFoCshCPGroupPdfByCPGroup(CPGroupID)
+            tmpdsFoCshCPGroupPdf = FendarenServices.SDFCashService.GetFoCshCPGroupPdfByCPGroup(GroupCode)
             ' Every stored member is marked for deletion and the ticked ones are added back below,
             ' so the update replaces the whole membership.
             For Each TmpdsFoCshCPGroupPdfRow As dsSDFCash.FoCshCPGroupPdfRow In tmpdsFoCshCPGroupPdf
@@ -71,7 +71,7 @@ Public Class FormCounterPartyGroup
                     Dim MyDsDatarow As dsSDFCash.FoCshCPGroupPdfRow
                     MyDsDatarow = tmpdsFoCshCPGroupPdf.NewFoCshCPGroupPdfRow
                     MyDsDatarow.qCPCode = CmbCounterParty.Items(i).Value.ToString.Substring(0, Pos - 1)
-                    MyDsDatarow.qCshCPGroup = CPGroupID
+                    MyDsDatarow.qCshCPGroup = GroupCode
                     MyDsDatarow.KeyInDate = DateTime.Now
                     MyDsDatarow.KeyInBy = SecurityManager.CurrentUser.U_ID
                     tmpdsFoCshCPGroupPdf.Rows.Add(MyDsDatarow)
@@ -86,6 +86,7 @@ Public Class FormCounterPartyGroup
                     FendarenServices.SDFCashService.UpdateFoCshCPGroupPdfByCPGroup(tmpdsFoCshCPGroupPdf)
                     MessageBox.Show(MYLanguage.Str_CPGroupChanged, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     MyTransaction.Complete()
+                    CPGroupID = GroupCode
                     Me.Close()
                 Catch ex As Exception
                     MyTransaction.Dispose()
