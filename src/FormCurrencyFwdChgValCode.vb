@@ -127,6 +127,9 @@ Public Class FormCurrencyFwdChgValCode
                 ' On success the grid is unbound rather than refreshed, so the user must list
                 ' again to see the new codes.
                 Call Initialize()
+            Else
+                MessageBox.Show(sErrMsg, MYLanguage.Col_Status, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DVTrn.DefaultView.RowFilter = ""
             End If
         Else
             MessageBox.Show("No Record Selected!", MYLanguage.Str_NoSelection, MessageBoxButtons.OK, MessageBoxIcon.Information)
