@@ -200,6 +200,9 @@ Public Class FormCustodianSDF
                             trans.Complete()
                         Catch ex As Exception
                             trans.Dispose()
+                            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                                Throw
+                            End If
                         End Try
                     End Using
                 Else
