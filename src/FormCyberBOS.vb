@@ -226,6 +226,7 @@ Public Class FormCyberBOS
             FormCyberBOSSetting = New FormCyberBOSSetting
             ' Modal, so this form waits until the settings dialog closes.
             FormCyberBOSSetting.ShowDialog()
+            FormCyberBOSSetting.Dispose()
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
