@@ -109,6 +109,7 @@ Public Class FormCyberBOSSetting
                 ' The tabs must already exist, so every S_SC_ID must match a category added in the
                 ' Load handler; otherwise ActiveTabPage is Nothing and the row fails.
                 ActiveTabPage = CType(TabMain.Controls("TabCategory" & dtSetting(iCount).S_SC_ID), DevExpress.XtraTab.XtraTabPage)
+                iMemoHeight = 2
                 ' S_ST_ID is expected to be 1 to 9, and SaveSetting reads each type back with the
                 ' same editor class.
                 Select Case dtSetting(iCount).S_ST_ID
@@ -213,8 +214,7 @@ Public Class FormCyberBOSSetting
                 ' must be unique within a category.
                 ctlSetting.Name = "Ctrl" & dtSetting(iCount).S_Name
                 ActiveTabPage.Controls.Add(ctlSetting)
-                iMemoHeight = 2
-                ' Each setting advances the cursor by 27 pixels (25 + 2); for example, y goes from
+                ' Each setting other than a memo advances the cursor by 27 pixels (25 + 2); for example, y goes from
                 ' 10 to 37.
                 SetValue(ActiveTabPage.Tag, 1, GetValue(ActiveTabPage.Tag.ToString, 1) + 25 + iMemoHeight)
                 ' The divider is 1 pixel high, placed 2 pixels above the cursor, and adds 3
@@ -312,10 +312,12 @@ Public Class FormCyberBOSSetting
                         End If
                     End If
                     bResult = True
+                    tx.Complete()
                 Catch ex As Exception
                     ' Failures here are not rethrown; a False result keeps the dialog open without
                     ' the success message.
                     bResult = False
+                    MessageBox.Show(ex.Message, MYLanguage.Str_Warning, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     tx.Dispose()
                 End Try
             End Using
