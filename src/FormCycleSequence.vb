@@ -59,8 +59,7 @@ Public Class FormCycleSequence
         ' Add any initialization after the InitializeComponent() call.
         Call ApplyUIText()
 
-        ' Init runs after ApplyUIText, so its literal "Save" replaces the localized button
-        ' caption.
+        ' Init runs after ApplyUIText and sets the localized Save button caption again.
         Call Init()         'Initialize Default Values
         ' Call this once only. A second call would record the already moved positions and shrink
         ' the form again.
@@ -82,7 +81,7 @@ Public Class FormCycleSequence
             cboSequence.Text = ""
             cmbCurrSequence.Text = ""
             cboEODLock.Text = ""
-            btnSave.Text = "Save"
+            btnSave.Text = MYLanguage.Btn_Save
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -213,10 +212,10 @@ Public Class FormCycleSequence
             ' In VB, comparing a string with Nothing treats Nothing as "", so empty text skips the
             ' lookup.
             If sender.text <> Nothing Then
-                ' Only the last character of the cycle text counts, so "3" gives " qCycle =2". The
+                ' The trailing number of the cycle text counts, so "3" gives " qCycle =2". The
                 ' cycle text is used even when the sender is the current-sequence box. An empty
-                ' cycle text makes Substring throw, which goes to the policy handler.
-                LoadCmbCtrl(sender, sender.text, " qCycle =" & CStr((CInt(CmbCycle.Text.Substring(CmbCycle.Text.Length - 1)) - 1)))
+                ' cycle text makes the conversion throw, which goes to the policy handler.
+                LoadCmbCtrl(sender, sender.text, " qCycle =" & CStr(GetCycleIndex(CmbCycle.Text)))
                 sender.showpopup()
             End If
         Catch ex As Exception
@@ -297,6 +296,14 @@ Public Class FormCycleSequence
         End Try
     End Sub
 
+    Private Function GetCycleIndex(ByVal v_sText As String) As Integer
+        Dim iStart As Integer = v_sText.Length
+        Do While iStart > 0 AndAlso Char.IsDigit(v_sText(iStart - 1))
+            iStart -= 1
+        Loop
+        Return CInt(v_sText.Substring(iStart)) - 1
+    End Function
+
     Private Sub LoadDetails()
         Try
             Dim dt As RS_Setting.dsClSetting._aaAAACycleSdfDataTable
@@ -304,8 +311,8 @@ Public Class FormCycleSequence
 
             dvpCyc.Validate()
 
-            ' The row index is the last digit minus 1, so "Cycle 3" gives 2.
-            iRowNo = (CInt(CmbCycle.EditValue.ToString.Substring(CmbCycle.EditValue.ToString.Length - 1)) - 1)
+            ' The row index is the trailing number minus 1, so "Cycle 3" gives 2.
+            iRowNo = GetCycleIndex(CmbCycle.EditValue.ToString)
 
             dt = FendarenServices.SettingService.GetCycleDetails(iRowNo)
 
@@ -342,7 +349,7 @@ Public Class FormCycleSequence
                 Dim iRowNo As Integer
 
                 strString = CmbCycle.EditValue.ToString
-                iRowNo = (CInt(strString.Substring(strString.Length - 1)) - 1)
+                iRowNo = GetCycleIndex(strString)
 
                 If bNew = True Then
                     strMsg = MYLanguage.Str_AddCycle
@@ -356,7 +363,8 @@ Public Class FormCycleSequence
 
                 If MessageBox.Show(strMsg, MYLanguage.Str_Confirmation, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     FendarenServices.SettingService.UpdateCycleSequence(iRowNo, strDesc, dtpBizDate.DateTime, dtpLstBizDate.DateTime _
-                                                           , dtpLstLstBizDate.DateTime, cboSequence.Text, CInt(cmbCurrSequence.Text), CBool(cboEODLock.Text))
+                                                           , dtpLstLstBizDate.DateTime, cboSequence.Text, CInt(cmbCurrSequence.Text) _
+                                                           , (cboEODLock.Text = MYLanguage.Str_True OrElse (cboEODLock.Text <> MYLanguage.Str_False AndAlso CBool(cboEODLock.Text))))
 
                     MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     bNew = False
