@@ -347,9 +347,9 @@ Partial Public Class FormDevEvtNUnderlyingSdf
 
     Private Sub chkFixStrikePrice_CheckedChanged(sender As Object, e As EventArgs)
         Try
-            ' Only the last character of the name is read as the tab number, so it matches the
-            ' suffix written by DuplicateControls only while tab numbers are single digits.
-            Dim tabNumber As String = sender.Name.Substring(sender.Name.Length - 1)
+            ' The trailing digits of the name are read as the tab number, so they match the
+            ' suffix written by DuplicateControls for any tab number.
+            Dim tabNumber As String = System.Text.RegularExpressions.Regex.Match(CStr(sender.Name), "\d+$").Value
             ' If no grid with this name exists, reading MainView throws before the Nothing check
             ' and the exception goes to the Catch block.
             Dim devEvtView As GridView = TryCast(CType(Controls.Find("gcDevEvtMngt" & tabNumber, True).FirstOrDefault(), GridControl).MainView, GridView)
