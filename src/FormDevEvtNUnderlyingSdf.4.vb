@@ -17,6 +17,7 @@ Partial Class FormDevEvtNUnderlyingSdf
             If DTDev.Rows.Count = 0 Then
 
                 MessageBox.Show("No Derivative Security found For Stock Code " & m_sStockCode, "Derivative Security", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                bLoad = False
 
                 Exit Sub
 
@@ -62,11 +63,11 @@ Partial Class FormDevEvtNUnderlyingSdf
                 ' empty grid.
                 LoadCpnObservationPeriod(DTCpn)
             Else
-                ' If the average coupon rate differs from the first row's rate, the rates are not
-                ' all equal, so the fixed-rate box is cleared. For example, 5, 5 and 6 average
-                ' 5.33, which is not 5. Rates of 5, 4 and 6 average 5 and leave the box unchanged.
+                ' If the highest coupon rate differs from the lowest, the rates are not
+                ' all equal, so the fixed-rate box is cleared. For example, 5, 5 and 6 clear
+                ' the box, and so do 5, 4 and 6.
                 ' This line never sets the box to checked.
-                If DTCpn.Compute("Sum(CouponRate)", "") / DTCpn.Rows.Count <> DTCpn(0).CouponRate Then
+                If DTCpn.Compute("Max(CouponRate)", "") <> DTCpn.Compute("Min(CouponRate)", "") Then
                     chkFixCouponRate1.Checked = False
                 End If
 
