@@ -62,7 +62,7 @@ Partial Public Class FormDevEvtNUnderlyingSdf
         Try
             Dim gvView As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
             Dim gcParent As DevExpress.XtraGrid.GridControl = gvView.GridControl
-            Dim iFocusedRowHandle As Integer = gvView.FocusedRowHandle
+            Dim iFocusedRowHandle As Integer = gvView.GetDataSourceRowIndex(gvView.FocusedRowHandle)
             If e.KeyCode = Keys.Delete Then
                 Call DeleteGridRow(gcParent, iFocusedRowHandle)
                 e.Handled = True
@@ -115,9 +115,10 @@ Partial Public Class FormDevEvtNUnderlyingSdf
                 Next
                 ' Increment PeriodNo
                 If sourceTable.Columns.Contains("PeriodNo") Then
-                    ' Numbering follows the row count, not the highest existing PeriodNo. With 5
-                    ' rows, the new row gets 6.
-                    newRow("PeriodNo") = sourceTable.Rows.Count + 1
+                    ' Numbering follows the highest existing PeriodNo. With a highest PeriodNo of
+                    ' 5, the new row gets 6.
+                    Dim oMaxPeriodNo As Object = sourceTable.Compute("MAX(PeriodNo)", "")
+                    newRow("PeriodNo") = If(IsDBNull(oMaxPeriodNo), 0, Convert.ToInt32(oMaxPeriodNo)) + 1
                 End If
                 ' Add the new row to the DataTable
                 sourceTable.Rows.Add(newRow)
@@ -195,8 +196,8 @@ Partial Public Class FormDevEvtNUnderlyingSdf
             If Not bLoad Then
                 Dim focusedRow As DataRow = v_GridView.GetFocusedDataRow()
                 Dim rowIndex As Integer = v_GridView.GetFocusedDataSourceRowIndex()
-                Dim nextRow As DataRow = v_GridView.GetDataRow(rowIndex + 1)
-                Dim firstRow As DataRow = v_GridView.GetDataRow(rowIndex)
+                Dim nextRow As DataRow = v_GridView.GetDataRow(v_GridView.GetRowHandle(rowIndex + 1))
+                Dim firstRow As DataRow = v_GridView.GetDataRow(v_GridView.GetRowHandle(rowIndex))
                 Dim txtSettLag As DevExpress.XtraEditors.TextEdit
                 ' Suffix 0 is the coupon grid, which has no lag box of its own and uses the first
                 ' underlying's KO settlement lag.
@@ -211,7 +212,7 @@ Partial Public Class FormDevEvtNUnderlyingSdf
                 If e.Column.FieldName = "EndDate" Then
                     ' The last row has no next row to carry the start date into.
                     If rowIndex <> v_GridView.RowCount - 1 Then
-                        If Not firstRow Is Nothing Then
+                        If Not firstRow Is Nothing AndAlso Not nextRow Is Nothing Then
                             If Not IsDBNull(firstRow("EndDate")) Then
                                 startDate = Convert.ToDateTime(firstRow("EndDate"))
                                 If controlSuffix = 0 Then
@@ -241,7 +242,7 @@ Partial Public Class FormDevEvtNUnderlyingSdf
                         ' DateAdd keeps the day of month where it can and clamps it otherwise. A
                         ' start of 31 January asks for 28 or 29 February before GetWorkDay is
                         ' applied with lag 0.
-                        focusedRow("EndDate") = FendarenServiceRef.FendarenServices.UtilityService.GetWorkDay(DateAdd(DateInterval.Month, 1, strtDate), 0, sCountryID)
+                        v_GridView.SetRowCellValue(v_GridView.FocusedRowHandle, "EndDate", FendarenServiceRef.FendarenServices.UtilityService.GetWorkDay(DateAdd(DateInterval.Month, 1, strtDate), 0, sCountryID))
                     End If
                 End If
                 ' When the box is ticked, a date edit is copied to the row at the same position in
