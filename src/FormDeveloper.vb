@@ -160,7 +160,10 @@ Public Class FormDeveloper
 
         ' The offset is the low nibble of the last hash byte, so 0 to 15; with a 20-byte SHA-1
         ' hash, offset + 4 never passes the end.
-        Dim hash As Byte() = New HMACSHA1(key).ComputeHash(counterData)
+        Dim hash As Byte()
+        Using hmac As New HMACSHA1(key)
+            hash = hmac.ComputeHash(counterData)
+        End Using
 
         Dim offset As Integer = hash(hash.Length - 1) And &HF
 
