@@ -143,6 +143,7 @@ Public Class FormDiminutionPct
             If DvpSave.Validate = True Then
                 Dim _FormAdd As New FormDiminutionPctEntry
                 _FormAdd.ShowDialog()
+                _FormAdd.Dispose()
                 ' The grid is reloaded however the dialog was closed.
                 Call LoadGrid()
             End If
@@ -173,6 +174,7 @@ Public Class FormDiminutionPct
                 fDet.Set_Key(iDate, iAgency, CInt(iStage), CInt(iSecured), iranking)
 
                 fDet.ShowDialog()
+                fDet.Dispose()
                 Call LoadGrid()
             End If
         Catch ex As Exception
