@@ -125,7 +125,7 @@ Public Class FormDiminutionPctEntry
 
                 ' The five key fields pick the record. If one exists, only its rates and key-in
                 ' audit fields are overwritten and its keys stay as stored.
-                ds = FendarenServices.CALSAVOSystemService.GetBoAAADiminutionPctTrnByDateStock(DtDate.DateTime.Date, CmbAgency.Text, TxtStage.EditValue, TxtSecured.EditValue, CmbRank.EditValue)
+                ds = FendarenServices.CALSAVOSystemService.GetBoAAADiminutionPctTrnByDateStock(DtDate.DateTime.Date, CmbAgency.EditValue, TxtStage.EditValue, TxtSecured.EditValue, CmbRank.EditValue)
 
                 Dim row As RS_CALSAVOSystem.dsCALSAVOSystem.BoAAADiminutionPctTrnRow
                 ' Changing the fetched row in place makes the service update it. A new row added
