@@ -111,9 +111,10 @@ Public Class FormEFMMapCashCPSDF
                     CmbCPCode.SetMyValue(dt(0).qCPCode)
 
                     ' Save finds the row by the stock code and external code text. Locking the
-                    ' stock code keeps the save on the loaded row.
+                    ' stock code and external code keeps the save on the loaded row.
                     CmbStockCode.Enabled = False
                     TxtEFMCashCPCode.Text = m_sExtMgrCPCode
+                    TxtEFMCashCPCode.Enabled = False
                     TxtCPFullName.Text = dt(0).FullCPName
                     TxtBBGTicker.Text = dt(0).BBGTicker
                 End If
