@@ -79,7 +79,9 @@ Public Class FormEInvoiceCP
                         chkEinvoice.Checked = False
                     End If
                 Else
-                    txtCPCode.EditValue = ""
+                    ' No stored row exists for this code, so the save adds it as a new record.
+                    M_bNewRecord = True
+                    txtCPCode.EditValue = v_sCPCode
                     txtCPName.EditValue = ""
                     TxtTINNo.EditValue = ""
                     txtRegNo.EditValue = ""
@@ -135,7 +137,7 @@ Public Class FormEInvoiceCP
     End Sub
 
     ''' <summary>
-    ''' True unless the constructor receives a code. This decides whether the save edits the loaded
+    ''' True unless the constructor receives a code with a stored row. This decides whether the save edits the loaded
     ''' row or adds a new one.
     ''' </summary>
     Dim M_bNewRecord As Boolean = True
@@ -308,6 +310,10 @@ Public Class FormEInvoiceCP
                     End If
 
                 Else
+                    ' A row left from an earlier failed save is dropped so only one row is sent. The
+                    ' table is cleared before the new row is made, because Clear drops the table's
+                    ' records, a detached row's too.
+                    DT.Clear()
                     Dim NewRow As FendarenServiceRef.RS_RadarPortFolio.DsProGenGST.aaAAAEInvoiceCounterPartySdfRow = DT.NewaaAAAEInvoiceCounterPartySdfRow()
                     NewRow.CounterPartyCode = If(txtCPCode.EditValue IsNot Nothing, txtCPCode.EditValue.ToString, "")
                     NewRow.CounterPartyName = If(txtCPName.EditValue IsNot Nothing, txtCPName.EditValue.ToString, "")
