@@ -65,24 +65,24 @@ Public Class FormEInvoiceCounterPartyDuplicate
             ' from the source, and the audit fields are set fresh.
             aRowCounterParty.CounterPartyCode = TxtDupNewCode.Text
             aRowCounterParty.CounterPartyName = TxtDupNewName.Text
-            aRowCounterParty.TIN = p_aaAAAEInvoiceCounterPartyOriTable(0).TIN
-            aRowCounterParty.RegistrationNo = p_aaAAAEInvoiceCounterPartyOriTable(0).RegistrationNo
-            aRowCounterParty.SSTNo = p_aaAAAEInvoiceCounterPartyOriTable(0).SSTNo
-            aRowCounterParty.Email = p_aaAAAEInvoiceCounterPartyOriTable(0).Email
-            aRowCounterParty.Address = p_aaAAAEInvoiceCounterPartyOriTable(0).Address
-            aRowCounterParty.Address1 = p_aaAAAEInvoiceCounterPartyOriTable(0).Address1
-            aRowCounterParty.Address2 = p_aaAAAEInvoiceCounterPartyOriTable(0).Address2
-            aRowCounterParty.PostalCode = p_aaAAAEInvoiceCounterPartyOriTable(0).PostalCode
-            aRowCounterParty.City = p_aaAAAEInvoiceCounterPartyOriTable(0).City
-            aRowCounterParty.State = p_aaAAAEInvoiceCounterPartyOriTable(0).State
-            aRowCounterParty.Country = p_aaAAAEInvoiceCounterPartyOriTable(0).Country
-            aRowCounterParty.Tel = p_aaAAAEInvoiceCounterPartyOriTable(0).Tel
-            aRowCounterParty.MSICCode = p_aaAAAEInvoiceCounterPartyOriTable(0).MSICCode
-            aRowCounterParty.ClassficationCode = p_aaAAAEInvoiceCounterPartyOriTable(0).ClassficationCode
-            aRowCounterParty.TaxType = p_aaAAAEInvoiceCounterPartyOriTable(0).TaxType
-            aRowCounterParty.IdentityType = p_aaAAAEInvoiceCounterPartyOriTable(0).IdentityType
-            aRowCounterParty.qBankAccNo = p_aaAAAEInvoiceCounterPartyOriTable(0).qBankAccNo
-            aRowCounterParty.EinvoiceFlag = p_aaAAAEInvoiceCounterPartyOriTable(0).EinvoiceFlag
+            aRowCounterParty("TIN") = p_aaAAAEInvoiceCounterPartyOriTable(0)("TIN")
+            aRowCounterParty("RegistrationNo") = p_aaAAAEInvoiceCounterPartyOriTable(0)("RegistrationNo")
+            aRowCounterParty("SSTNo") = p_aaAAAEInvoiceCounterPartyOriTable(0)("SSTNo")
+            aRowCounterParty("Email") = p_aaAAAEInvoiceCounterPartyOriTable(0)("Email")
+            aRowCounterParty("Address") = p_aaAAAEInvoiceCounterPartyOriTable(0)("Address")
+            aRowCounterParty("Address1") = p_aaAAAEInvoiceCounterPartyOriTable(0)("Address1")
+            aRowCounterParty("Address2") = p_aaAAAEInvoiceCounterPartyOriTable(0)("Address2")
+            aRowCounterParty("PostalCode") = p_aaAAAEInvoiceCounterPartyOriTable(0)("PostalCode")
+            aRowCounterParty("City") = p_aaAAAEInvoiceCounterPartyOriTable(0)("City")
+            aRowCounterParty("State") = p_aaAAAEInvoiceCounterPartyOriTable(0)("State")
+            aRowCounterParty("Country") = p_aaAAAEInvoiceCounterPartyOriTable(0)("Country")
+            aRowCounterParty("Tel") = p_aaAAAEInvoiceCounterPartyOriTable(0)("Tel")
+            aRowCounterParty("MSICCode") = p_aaAAAEInvoiceCounterPartyOriTable(0)("MSICCode")
+            aRowCounterParty("ClassficationCode") = p_aaAAAEInvoiceCounterPartyOriTable(0)("ClassficationCode")
+            aRowCounterParty("TaxType") = p_aaAAAEInvoiceCounterPartyOriTable(0)("TaxType")
+            aRowCounterParty("IdentityType") = p_aaAAAEInvoiceCounterPartyOriTable(0)("IdentityType")
+            aRowCounterParty("qBankAccNo") = p_aaAAAEInvoiceCounterPartyOriTable(0)("qBankAccNo")
+            aRowCounterParty("EinvoiceFlag") = p_aaAAAEInvoiceCounterPartyOriTable(0)("EinvoiceFlag")
             aRowCounterParty.KeyInDate = FendarenServices.UtilityService.g_dtSysNow
             aRowCounterParty.KeyInBy = SecurityManager.CurrentUser.U_ID
 
@@ -98,11 +98,13 @@ Public Class FormEInvoiceCounterPartyDuplicate
                 Try
                     FendarenServices.RadarPortFolioService.UpdateEInvoiceCP(p_aaAAAEInvoiceCounterPartyTable)
 
-                    MessageBox.Show(MYLanguage.Str_CPChangesSaveSuccessfully, MYLanguage.Str_SuccessfullySaved, MessageBoxButtons.OK, MessageBoxIcon.Information)
-
-                    ' Complete is called only after the service call succeeds and the message is
-                    ' closed. Any exception before it leaves the scope uncompleted.
+                    ' Complete is called only after the service call succeeds, and the scope is
+                    ' disposed before the message is shown. Any exception before it leaves the
+                    ' scope uncompleted.
                     scope0.Complete()
+                    scope0.Dispose()
+
+                    MessageBox.Show(MYLanguage.Str_CPChangesSaveSuccessfully, MYLanguage.Str_SuccessfullySaved, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     Me.Close()
                 Catch ex As Exception
