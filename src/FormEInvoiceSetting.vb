@@ -104,7 +104,7 @@ Public Class FormEInvoiceSetting
             Dim drSetting As New RS_Setting.dsClSetting._SettingDataTable
             Dim drOption As RS_Setting.dsClSetting._SettingOptionDataTable
             Dim ctrl As Control = New Control
-            Dim pt As Integer = 0
+            Dim pt As Integer = -2
 
             drSetting = FendarenServices.SettingService.GetSettingByType("EINVOICE")
             Dim ctlTab As DevExpress.XtraTab.XtraTabPage
@@ -232,10 +232,10 @@ Public Class FormEInvoiceSetting
                     ctrl.Enabled = False
                 End If
                 ctlTab.Controls.Add(ctrl)
-                pt = -2
-                ' Each setting row moves the cursor down 23 pixels (25 + pt, with pt at -2), so
-                ' rows start at 10, 33, 56 and so on.
+                ' Each setting row moves the cursor down 25 + pt pixels. pt is -2 except after a
+                ' memo, so plain rows start at 10, 33, 56 and so on.
                 SetValue(ctlTab.Tag, 1, GetValue(ctlTab.Tag.ToString, 1) + 25 + pt)
+                pt = -2
                 ' The separator line takes 3 pixels. It is drawn 2 pixels above the new cursor, in
                 ' the gap before the next row.
                 If drSetting(i).S_PutLineAfter = 1 Then
@@ -289,7 +289,9 @@ Public Class FormEInvoiceSetting
                         drSetting(i).S_Value = DirectCast(ctlTab.Controls(ctlName), DevExpress.XtraEditors.CheckEdit).Checked
                     Case RS_Setting.e_SettingType.Date
                         ' The date is written in the same format string used to parse it on load.
-                        drSetting(i).S_Value = Format(DirectCast(ctlTab.Controls(ctlName), DevExpress.XtraEditors.DateEdit).DateTime, MdlGlobal.g_DefaultDateFormatString)
+                        If DirectCast(ctlTab.Controls(ctlName), DevExpress.XtraEditors.DateEdit).DateTime <> DateTime.MinValue Then
+                            drSetting(i).S_Value = Format(DirectCast(ctlTab.Controls(ctlName), DevExpress.XtraEditors.DateEdit).DateTime, MdlGlobal.g_DefaultDateFormatString)
+                        End If
                     Case RS_Setting.e_SettingType.Filename
                         drSetting(i).S_Value = DirectCast(ctlTab.Controls(ctlName), DevExpress.XtraEditors.ButtonEdit).Text
                     Case RS_Setting.e_SettingType.CodeOption
@@ -303,7 +305,7 @@ Public Class FormEInvoiceSetting
             FendarenServices.SettingService.UpdateSettingByType("EINVOICE", drSetting)
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+            Throw
         End Try
     End Sub
 
