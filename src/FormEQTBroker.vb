@@ -234,13 +234,24 @@ Public Class FormEQTBroker
                             v_strSQL = "SELECT qFundcode FROM aaAAAFundSdf WHERE Inactive =0 AND ShadowFlag = 0 AND qCompanyID LIKE '" & v_CmbCPCode.Replace("'", "''") & "'"
                             DT_All = FendarenServices.CommonService.RunQuery(v_strSQL).Tables(0)
 
-                            'Delete first then insert
-                            FendarenServices.SDFEquityService.DeletAllByBroker_Exchange(CmbBroker.Text, CmbExchange.Text)
+                            'Delete first then insert when every company is chosen; otherwise update or insert per fund
+                            If v_CmbCPCode = "%%" Then
+                                FendarenServices.SDFEquityService.DeletAllByBroker_Exchange(CmbBroker.Text, CmbExchange.Text)
+                            End If
 
                             Dim dtNewEQTBroker As New RS_SDFEquity.dsSDFEquity.FoEqtBrokerPdfDataTable
 
                             For i = 0 To DT_All.Rows.Count - 1
-                                Dim dr As RS_SDFEquity.dsSDFEquity.FoEqtBrokerPdfRow = dtNewEQTBroker.NewFoEqtBrokerPdfRow
+                                Dim dtOld As RS_SDFEquity.dsSDFEquity.FoEqtBrokerPdfDataTable = Nothing
+                                If v_CmbCPCode <> "%%" Then
+                                    dtOld = FendarenServices.SDFEquityService.GetEQTBrokerByCPFundExchange(CmbBroker.Text, DT_All(CInt(i))(0).ToString, CmbExchange.Text)
+                                End If
+                                Dim dr As RS_SDFEquity.dsSDFEquity.FoEqtBrokerPdfRow
+                                If dtOld IsNot Nothing AndAlso dtOld.Rows.Count > 0 Then
+                                    dr = dtOld(0)
+                                Else
+                                    dr = dtNewEQTBroker.NewFoEqtBrokerPdfRow
+                                End If
 
                                 dr.qCPCode = CmbBroker.Text
                                 ' Column 0 is qFundcode, the only column selected.
@@ -251,7 +262,11 @@ Public Class FormEQTBroker
                                 dr.KeyInDate = FendarenServices.UtilityService.g_dtSysNow 'Log Date
                                 dr.KeyInBy = SecurityManager.CurrentUser.U_ID 'Log User
 
-                                dtNewEQTBroker.Rows.Add(dr)
+                                If dr.RowState = System.Data.DataRowState.Detached Then
+                                    dtNewEQTBroker.Rows.Add(dr)
+                                Else
+                                    dtNewEQTBroker.ImportRow(dr)
+                                End If
                             Next
 
                             FendarenServices.SDFEquityService.UpdateFoEqtBrokerPdf(dtNewEQTBroker)
