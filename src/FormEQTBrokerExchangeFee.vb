@@ -221,6 +221,7 @@ Public Class FormEQTBrokerExchangeFee
                                 Me.Close()
                             Catch ex As Exception
                                 Trans.Dispose()
+                                Throw
                             End Try
                         End Using
                     Else
