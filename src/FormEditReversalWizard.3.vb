@@ -85,7 +85,9 @@ Partial Public Class FormEditReversalWizard
                         gvTransaction.OptionsSelection.EnableAppearanceFocusedRow = False
                         gvTransaction.OptionsSelection.EnableAppearanceFocusedCell = False
 
-                        gcTransaction.LevelTree.Nodes.Add("Settlement", gvSettlementRev)
+                        If gcTransaction.LevelTree.Nodes("Settlement") Is Nothing Then
+                            gcTransaction.LevelTree.Nodes.Add("Settlement", gvSettlementRev)
+                        End If
                     End If
                     gvTransaction.BestFitColumns()
                 Case "PgStatus"
