@@ -31,6 +31,7 @@ Partial Public Class FormEditReversalWizard
 
                     Case "Yield", "TranPrice", "UnitFaceValue"
                         If gvRelatedTrnEdit.GetRowCellValue(gvRelatedTrnEdit.FocusedRowHandle, e.Column.FieldName) IsNot Nothing AndAlso gvRelatedTrnEdit.GetRowCellValue(gvRelatedTrnEdit.FocusedRowHandle, e.Column.FieldName).ToString.Length > 0 Then
+                            If IsNumeric(gvRelatedTrnEdit.GetFocusedRowCellValue("Yield")) Then dYield = CDbl(gvRelatedTrnEdit.GetFocusedRowCellValue("Yield"))
                             If e.Column.FieldName = "TranPrice" Then
                                 If dt(0).Term = 0 Then
                                     dYield = GetBndYieldDisc(gvRelatedTrnEdit.GetFocusedRowCellValue("ValueDate"), dt(0).MaturityDate, dt(0).ExcelBasis, gvRelatedTrnEdit.GetFocusedRowCellValue("TranPrice"))
