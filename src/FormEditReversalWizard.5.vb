@@ -54,7 +54,7 @@ Partial Public Class FormEditReversalWizard
                     ' For other selections, the first row's trade date seeds the date used for the
                     ' single roll after the loop.
                     RevFxDate = MyTblX(i)("TradeDate")
-                ElseIf Date.Compare(RevFxDate, MyTblX(i)("TradeDate")) = 2 Then
+                ElseIf Date.Compare(RevFxDate, MyTblX(i)("TradeDate")) > 0 Then
                     RevFxDate = MyTblX(i)("TradeDate")
                 End If
                 gvStatus.SetRowCellValue(i, "Status", GridStatus.Completed)
