@@ -68,7 +68,7 @@ Public Class FormEmailPlacementSlip
         Try
             ' The table is filled by LoadGridAndText, so a send needs a fund group to have been
             ' loaded first.
-            If dtCsh.Rows.Count > 0 Then
+            If dtCsh IsNot Nothing AndAlso dtCsh.Rows.Count > 0 Then
                 For i As Integer = 0 To dtCsh.Rows.Count - 1
                     ' Only the first breached row prompts, and the user answers once. Yes stops
                     ' scanning and goes on to send; No abandons the whole send.
