@@ -128,7 +128,6 @@ Public Class FormEmailToFundHouse
                 MessageBox.Show("Sent!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If
-            MessageBox.Show("No data to send.", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
             ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
