@@ -305,7 +305,7 @@ Public Class FormExportByPrincipal
                         ' contents into the still-open file.
                         Using archive As New System.IO.Compression.ZipArchive(zipToOpen, System.IO.Compression.ZipArchiveMode.Create, True)
 
-                            Dim reportDocument As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
+                            Using reportDocument As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
                             ' Loads the path directly without the "_ar.rpt" substitution. One
                             ' document is reused for all clients, with its parameters overwritten
                             ' on each pass.
@@ -333,6 +333,7 @@ Public Class FormExportByPrincipal
                                 End Using
 
                             Next
+                            End Using
                         End Using
 
                     End Using
@@ -420,7 +421,7 @@ Public Class FormExportByPrincipal
                     Directory.CreateDirectory(shareFolder)
                 End If
 
-                Dim reportDocument As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
+                Using reportDocument As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
                 reportDocument.Load(_reportDocument.FilePath)
                 Dim processIndex As Integer = 1
                 ' to find out are there more than one branch code for the same principal
@@ -499,6 +500,7 @@ Public Class FormExportByPrincipal
                     processIndex += 1
 
                 Next
+                End Using
                 MsgBox($"File downloaded to {shareFolder} successfully", MsgBoxStyle.Information, "Download Success")
             Else
                 MessageBox.Show($"Unsupported Report - {Me._reportId}", MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
