@@ -275,7 +275,7 @@ Public Class FormFOBatchUploadWizard
 
                             Me.GridControl2.Focus()
                             Me.GridView2.FocusedRowHandle = 0
-                            Me.GridView2.FocusedRowHandle = Me.DTListSelected.Rows.Count - 1
+                            Me.GridView2.FocusedRowHandle = Me.GridView2.RowCount - 1
 
                             Exit For
                         End If
