@@ -248,7 +248,7 @@ Public Class FormFWDCurHedgeRatio
         If DTHedgeRatio.Rows.Count > 0 Then
             Missingcurr = "("
             For i As Integer = 0 To DTHedgeRatio.Rows.Count - 1
-                Missingcurr = Missingcurr & "'" & Replace(DTHedgeRatio(i).HedgeCurrency, "'", "''") & "',"
+                Missingcurr = Missingcurr & "'" & Replace(If(DTHedgeRatio(i).RowState = DataRowState.Deleted, DTHedgeRatio(i)("HedgeCurrency", DataRowVersion.Original).ToString, DTHedgeRatio(i).HedgeCurrency), "'", "''") & "',"
             Next
             Missingcurr = Microsoft.VisualBasic.Left(Missingcurr, Len(Missingcurr) - 1) & ")"
         Else
