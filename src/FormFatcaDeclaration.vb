@@ -47,7 +47,14 @@ Public Class FormFatcaDeclaration
     Private Sub init()
         bCorporate = False
 
+        Dim oldPages As New List(Of XtraTabPage)
+        For Each page As XtraTabPage In TabMain.TabPages
+            oldPages.Add(page)
+        Next
         TabMain.TabPages.Clear()
+        For Each page As XtraTabPage In oldPages
+            page.Dispose()
+        Next
 
     End Sub
 
@@ -256,9 +263,9 @@ Public Class FormFatcaDeclaration
                         If dtClientPersonalization.Rows.Count > 0 Then
                             ctrCmb.EditValue = dtClientPersonalization(0)("AnswerValue")
                         Else
-                            ' With no saved answer, the dropdown starts at the first setting row's
-                            ' value.
-                            ctrCmb.EditValue = DTSetting(0).S_Value
+                            ' With no saved answer, the dropdown starts at the value of the
+                            ' setting row at the same position.
+                            ctrCmb.EditValue = DTSetting(i).S_Value
                         End If
 
                         ModClientUtility.BestFitColumns(ctrl)
