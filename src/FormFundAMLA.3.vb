@@ -164,7 +164,7 @@ Partial Public Class FormFundAMLA
 
                     Case "CMBBIRTHTOWN"
                         If CmbBirthCountry.EditValue = Nothing Then
-                            System.Windows.Forms.MessageBox.Show(MYLanguage.Str_SelectState1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            System.Windows.Forms.MessageBox.Show(MYLanguage.Str_SelectCountry1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Exit Sub
                         Else
                             LoadCMBCtrl(sender, sender.text)
@@ -209,7 +209,7 @@ Partial Public Class FormFundAMLA
 
                     Case "CMBBIRTHTOWNCP"
                         If CmbBirthCountryCP.EditValue = Nothing Then
-                            System.Windows.Forms.MessageBox.Show(MYLanguage.Str_SelectState1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            System.Windows.Forms.MessageBox.Show(MYLanguage.Str_SelectCountry1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Exit Sub
                         Else
                             LoadCMBCtrl(sender, sender.text)

@@ -52,7 +52,7 @@ Partial Public Class FormFundAMLA
                         End If
                     Case "CMBBIRTHTOWN"
                         If CmbBirthCountry.EditValue = Nothing Then
-                            MessageBox.Show(MYLanguage.Str_SelectState1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            MessageBox.Show(MYLanguage.Str_SelectCountry1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Else
                             LoadCMBCtrl(sender, sender.text)
                             sender.ShowPopup()
@@ -93,7 +93,7 @@ Partial Public Class FormFundAMLA
                         End If
                     Case "CMBBIRTHTOWNCP"
                         If CmbBirthCountryCP.EditValue = Nothing Then
-                            MessageBox.Show(MYLanguage.Str_SelectState1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            MessageBox.Show(MYLanguage.Str_SelectCountry1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Else
                             LoadCMBCtrl(sender, sender.text)
                             sender.ShowPopup()
