@@ -147,6 +147,7 @@ Partial Public Class FormFundAMLA
                     Else
                         If MsgBox(MYLanguage.Str_RecordNotFound & "! " & MYLanguage.Str_CreateNew, MsgBoxStyle.YesNo, MYLanguage.Str_RecordNotFound) = MsgBoxResult.Yes Then
                             odsCMB.TableName = "NEW"
+                            If String.IsNullOrEmpty(v_sKey) Then v_sKey = v_ObjCmb.Text
                             odsCMB.Rows.Add(v_sKey)
                             odsCMB.AcceptChanges()
                             ModClientUtility.SetCMB(v_ObjCmb, odsCMB, StrDisp, StrCol, StrWidth, 0, 0)
