@@ -378,8 +378,9 @@ Partial Public Class FormFundAMLA
             DT = FendarenServices.SDFTranService.GetAmlaByFundCode(CmbFundCode.EditValue.ToString)
 
             If DT.Rows.Count > 0 Then
-                ' Every EditValue here must be non-Nothing. Calling ToString on an empty editor
-                ' throws, and the AMLA update is then skipped.
+                ' Every EditValue here must be non-Nothing, except the corporate and control person
+                ' editors, which fall back to the same placeholders used for a new row. Calling
+                ' ToString on any other empty editor throws, and the AMLA update is then skipped.
                 DT.Item(0).qFundCode = CmbFundCode.EditValue.ToString
                 DT.Item(0).Salutation = CmbSalutation.EditValue.ToString
                 DT.Item(0).Surname = TxtSurName.EditValue.ToString
@@ -408,15 +409,15 @@ Partial Public Class FormFundAMLA
                 DT.Item(0).MCity = TxtMailCity.EditValue.ToString
                 DT.Item(0).MState = TxtMailState.EditValue.ToString
                 DT.Item(0).MCountry = CMBMailCountry.EditValue.ToString
-                DT.Item(0).ComRegNo = TxtCompanyRegNo.EditValue.ToString
-                DT.Item(0).CorporateName = TxtCorporateName.EditValue.ToString
+                DT.Item(0).ComRegNo = If(TxtCompanyRegNo.EditValue, "N/A").ToString
+                DT.Item(0).CorporateName = If(TxtCorporateName.EditValue, "N/A").ToString
 
-                DT.Item(0).EntityType = CmbEntityType.EditValue.ToString
-                DT.Item(0).Department = TxtDepartment.EditValue.ToString
-                DT.Item(0).InceptionDate = DtpInceptionDate.EditValue.ToString
+                DT.Item(0).EntityType = If(CmbEntityType.EditValue, "N/A").ToString
+                DT.Item(0).Department = If(TxtDepartment.EditValue, "N/A").ToString
+                DT.Item(0).InceptionDate = If(DtpInceptionDate.EditValue, "1-jan-1900").ToString
 
-                DT.Item(0).CorporateStatus = CmbCorpStatus.EditValue.ToString
-                DT.Item(0).CorporateIncomeSource = CmbCorpIncomeSource.EditValue.ToString
+                DT.Item(0).CorporateStatus = If(CmbCorpStatus.EditValue, "Others").ToString
+                DT.Item(0).CorporateIncomeSource = If(CmbCorpIncomeSource.EditValue, "Others").ToString
                 DT.Item(0).IncomeTaxNumber = TxtIncomeTax.EditValue.ToString
                 DT.Item(0).LastKeyInBy = SecurityManager.CurrentUser.U_ID
                 DT.Item(0).LastKeyInDate = FendarenServices.UtilityService.g_dtSysNow()
@@ -425,13 +426,13 @@ Partial Public Class FormFundAMLA
                 DT.Item(0).ClientType = CmbClientType.EditValue.ToString
                 DT.Item(0).BirthTown = CmbBirthTown.EditValue.ToString
                 DT.Item(0).BirthCountry = CmbBirthCountry.EditValue.ToString
-                DT.Item(0).ControlPLP = CmbPLPCP.EditValue.ToString
-                DT.Item(0).ControlPT = CmbPTCP.EditValue.ToString
-                DT.Item(0).ControlPLA = CmbPLACP.EditValue.ToString
+                DT.Item(0).ControlPLP = If(CmbPLPCP.EditValue, "Control by other means").ToString
+                DT.Item(0).ControlPT = If(CmbPTCP.EditValue, "Other").ToString
+                DT.Item(0).ControlPLA = If(CmbPLACP.EditValue, "Other-Equivalent").ToString
                 DT.Item(0).TaxDeclare = TaxDeclareCP
                 DT.Item(0).TaxDeclareCP = TaxDeclare
-                DT.Item(0).RelevantLegalName = Me.TxtLegalNameCP.EditValue.ToString
-                DT.Item(0).qControlPersonCode = CmbControlPersonCode.EditValue.ToString
+                DT.Item(0).RelevantLegalName = If(Me.TxtLegalNameCP.EditValue, "N/A").ToString
+                DT.Item(0).qControlPersonCode = If(CmbControlPersonCode.EditValue, "N/A").ToString
                 FendarenServices.SDFTranService.UpdateAmla(DT)
 
                 MessageBox.Show("AMLA's Changes Saved.", "Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
