@@ -362,6 +362,7 @@ Public Class FormFundAccrualFee
     Private Function GetExistFeeType() As String
         Dim sFeeType As String = ""
         For i As Integer = 0 To DTFee.Rows.Count - 1
+            If DTFee(i).RowState = DataRowState.Deleted Then Continue For
             If sFeeType = "" Then
                 sFeeType = DTFee(i)("qFeeType")
             Else
@@ -398,10 +399,6 @@ Public Class FormFundAccrualFee
         Try
             If dvpFee.Validate() Then
 
-                If Not DTTempFee Is Nothing Then
-                    DTTempFee.Clear()
-                End If
-
                 ' Calc method "F" means a formula. The formula memo must be filled in, and base
                 ' value and settle code, which are checked by dvpBaseValue, are not required.
                 If cmbFeeCalcMethod.EditValue = "F" Then
@@ -410,6 +407,10 @@ Public Class FormFundAccrualFee
                     End If
                 ElseIf Not dvpBaseValue.Validate() Then
                     Exit Sub
+                End If
+
+                If Not DTTempFee Is Nothing Then
+                    DTTempFee.Clear()
                 End If
 
 
@@ -544,7 +545,7 @@ Public Class FormFundAccrualFee
             ' This is the index in the data source, not the visible position, so DTFee(row) reads
             ' the correct record after sorting. Merge appends rows at the end, so existing indexes
             ' do not move.
-            Dim row As Integer = gvFee.GetFocusedDataSourceRowIndex
+            Dim row As Integer = DTFee.Rows.IndexOf(gvFee.GetDataRow(gvFee.FocusedRowHandle))
 
             ' Editing needs one real fund. "%%" stands for all funds and empty means none is
             ' chosen.
@@ -714,6 +715,7 @@ Public Class FormFundAccrualFee
             ' The formula and fields are taken from the dialog however it was closed.
             mmFormula.Text = dlg.GrabFormula
             sFields = dlg.GrabFormulaFields
+            dlg.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
