@@ -126,7 +126,7 @@ Partial Public Class FormFundAMLA
             ' Only the focused row gets the lookup editor; other rows show the column's default
             ' editor. The country list is fetched from the service each time this fires for that
             ' cell.
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView1.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView1.FocusedRowHandle Then
                 cmbCountryIDIndividual.DataSource = FendarenServiceRef.FendarenServices.UtilityService.GetLookUpData("qCountryID|CountryName", "aaAAACountrySdf", Nothing, Nothing, Nothing, Nothing)
                 ' Display and value are both the country ID, so the cell stores and shows the
                 ' code, not the country name.
@@ -136,7 +136,7 @@ Partial Public Class FormFundAMLA
                 e.RepositoryItem = cmbCountryIDIndividual
             End If
 
-            If e.Column.FieldName = "Reason" And e.RowHandle = GridView1.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = GridView1.FocusedRowHandle Then
                 Dim dt As New DataTable
                 dt.TableName = "dtTransfer"
                 dt.Columns.Add("Reason")
@@ -164,7 +164,7 @@ Partial Public Class FormFundAMLA
     Private Sub GridView2_CustomRowCellEdit(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView2.CustomRowCellEdit
         Try
 
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView2.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView2.FocusedRowHandle Then
                 cmbCountryIDCP.DataSource = FendarenServiceRef.FendarenServices.UtilityService.GetLookUpData("qCountryID|CountryName", "aaAAACountrySdf", Nothing, Nothing, Nothing, Nothing)
                 cmbCountryIDCP.DisplayMember = "qCountryID"
                 cmbCountryIDCP.ValueMember = "qCountryID"
@@ -172,7 +172,7 @@ Partial Public Class FormFundAMLA
                 e.RepositoryItem = cmbCountryIDCP
             End If
 
-            If e.Column.FieldName = "Reason" And e.RowHandle = GridView2.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = GridView2.FocusedRowHandle Then
                 Dim dt As New DataTable
                 dt.TableName = "dtTransfer"
                 dt.Columns.Add("Reason")
@@ -197,7 +197,7 @@ Partial Public Class FormFundAMLA
     Private Sub GridView3_CustomRowCellEdit(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView3.CustomRowCellEdit
         Try
 
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView3.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView3.FocusedRowHandle Then
                 cmbCountryIDCPR.DataSource = FendarenServiceRef.FendarenServices.UtilityService.GetLookUpData("qCountryID|CountryName", "aaAAACountrySdf", Nothing, Nothing, Nothing, Nothing)
                 cmbCountryIDCPR.DisplayMember = "qCountryID"
                 cmbCountryIDCPR.ValueMember = "qCountryID"
@@ -205,7 +205,7 @@ Partial Public Class FormFundAMLA
                 e.RepositoryItem = cmbCountryIDCPR
             End If
 
-            If e.Column.FieldName = "Reason" And e.RowHandle = GridView3.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = GridView3.FocusedRowHandle Then
                 Dim dt As New DataTable
                 dt.TableName = "dtTransfer"
                 dt.Columns.Add("Reason")
