@@ -104,7 +104,7 @@ Partial Public Class FormFundControlPerson
                         If CmbBirthCountry.EditValue = Nothing Then
                             MessageBox.Show(MYLanguage.Str_SelectState1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Else
-                            LoadCMBCtrl(sender, sender.text)
+                            LoadCMBCtrl(sender)
                             sender.ShowPopup()
                         End If
                     Case Else
