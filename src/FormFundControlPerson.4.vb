@@ -14,7 +14,7 @@ Partial Public Class FormFundControlPerson
     ''' </summary>
     Private Sub GridView1_CustomRowCellEdit(sender As Object, e As CustomRowCellEditEventArgs) Handles GridView1.CustomRowCellEdit
         Try
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView1.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView1.FocusedRowHandle Then
                 ' The country list is fetched from the service each time the event fires for the
                 ' focused row's country cell.
                 cmbCountryIDCP.DataSource = FendarenServiceRef.FendarenServices.UtilityService.GetLookUpData("qCountryID|CountryName", "aaAAACountrySdf", Nothing, Nothing, Nothing, Nothing)
@@ -24,7 +24,7 @@ Partial Public Class FormFundControlPerson
                 e.RepositoryItem = cmbCountryIDCP
             End If
 
-            If e.Column.FieldName = "Reason" And e.RowHandle = GridView1.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = GridView1.FocusedRowHandle Then
                 Dim dTransferTbl As New DataTable
                 dTransferTbl.TableName = "dtTransfer"
                 dTransferTbl.Columns.Add("Reason")
