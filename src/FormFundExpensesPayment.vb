@@ -229,10 +229,11 @@ Public Class FormFundExpensesPayment
         End Try
     End Sub
     Private Sub FormGSTNewEntryCrDr_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Initialize runs here a second time after the constructor. Any value set on the form
-        ' before it is shown, such as through GetGridData, is reset to its default here, and the
-        ' payment date goes back to the business date.
-        Me.Initialize()
+        ' Initialize runs here a second time after the constructor, unless the form was
+        ' prefilled through GetGridData, in which case those values are kept.
+        If Not bCrDrNote Then
+            Me.Initialize()
+        End If
     End Sub
     Sub Initialize()
         Try
@@ -449,8 +450,8 @@ Public Class FormFundExpensesPayment
                     Me.cmbPayeeCode.SetMyValue(adap(0)("qPayeeCode"))
                     Me.cmbPayeeBankAccNo.SetMyValue(adap(0)("PayeeBankAccNo"))
                     Me.cmbPayeeBankCPCode.SetMyValue(adap(0)("PayeeBankCPCode"))
-                    Me.rtbPayeeBankAccName.Text = adap(0)("PayeeBankAccName")
-                    Me.rtbPayeeEmail.Text = adap(0)("Email")
+                    Me.rtbPayeeBankAccName.Text = adap(0)("PayeeBankAccName").ToString()
+                    Me.rtbPayeeEmail.Text = adap(0)("Email").ToString()
                 End If
             Else
                 Me.cmbPayeeCode.SetMyValue("")
