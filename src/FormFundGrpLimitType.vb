@@ -269,7 +269,7 @@ Public Class FormFundGrpLimitType
 
     Private Sub CmbDenominator_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbDenominator.SelectedIndexChanged
         Try
-            If CmbDenominator.SelectedText = "USER_DEFINE_VALUE" Then
+            If CmbDenominator.Text = "USER_DEFINE_VALUE" Then
                 TxtDenoUDV.Enabled = True
             Else
                 TxtDenoUDV.Text = 0
