@@ -601,9 +601,9 @@ Partial Public Class FormFundPrincipal
                             DTSaveJointApplicant(0).EducationLevel = IIf(IsNothing(TxtEducationLevel.EditValue), "", Trim(TxtEducationLevel.EditValue))
 
                             If RadioGroup3.SelectedIndex = 0 Then
-                                DTSaveJointApplicant(0).IsVulnerable = False
-                            Else
                                 DTSaveJointApplicant(0).IsVulnerable = True
+                            Else
+                                DTSaveJointApplicant(0).IsVulnerable = False
                             End If
 
                             DTSaveJointApplicant(0).ClientTier = IIf(IsNothing(CmbIndClientTier.EditValue), "", Trim(CmbIndClientTier.EditValue))
@@ -747,9 +747,9 @@ Partial Public Class FormFundPrincipal
                             dr.EducationLevel = IIf(IsNothing(TxtEducationLevel.EditValue), "", Trim(TxtEducationLevel.EditValue))
 
                             If RadioGroup3.SelectedIndex = 0 Then
-                                dr.IsVulnerable = False
-                            Else
                                 dr.IsVulnerable = True
+                            Else
+                                dr.IsVulnerable = False
                             End If
                             dr.ClientTier = IIf(IsNothing(CmbIndClientTier.EditValue), "", Trim(CmbIndClientTier.EditValue))
 
