@@ -579,10 +579,10 @@ Partial Public Class FormFundPrincipal
                                 ' This looks for a tagging row whose control person is still the
                                 ' "N/A" placeholder. If one exists, it is updated with the entered
                                 ' control person instead of a second tagging row being added.
-                                DTCheckTagging = FendarenServices.SDFTranService.GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson(CmbFundCode.EditValue, DTTagging(0).Principal, "N/A")
+                                DTCheckTagging = FendarenServices.SDFTranService.GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson(CmbFundCode.EditValue, DTTagging(x).Principal, "N/A")
 
                                 If DTCheckTagging.Rows.Count > 0 Then
-                                    FendarenServices.SDFTranService.UpdateAmlaTaggingByFundNPrincipalNControlPerson(m_Code, DTCheckTagging(x).Principal, TxtTagControlPerson.Text, CmbTagRank.EditValue, CmbBeneficialFlag.EditValue, TxtRelationship.Text)
+                                    FendarenServices.SDFTranService.UpdateAmlaTaggingByFundNPrincipalNControlPerson(m_Code, DTCheckTagging(0).Principal, TxtTagControlPerson.Text, CmbTagRank.EditValue, CmbBeneficialFlag.EditValue, TxtRelationship.Text)
                                 Else
                                     Dim drINDNew As FendarenServiceRef.RS_SDFTran.dsSDFTran.aaAAAAmlaTaggingSdfRow
                                     drINDNew = DTAmlaTagging.NewaaAAAAmlaTaggingSdfRow
@@ -595,6 +595,7 @@ Partial Public Class FormFundPrincipal
 
                                     DTAmlaTagging.Rows.Add(drINDNew)
                                     FendarenServices.SDFTranService.UpdateAmlaTagging(DTAmlaTagging)
+                                    DTAmlaTagging.AcceptChanges()
 
                                 End If
                             Next
