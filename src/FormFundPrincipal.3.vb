@@ -221,7 +221,7 @@ Partial Public Class FormFundPrincipal
                     Case "CMBBIRTHTOWN"
                         ' A birth town can only be searched once a birth country is chosen.
                         If CmbBirthCountry.EditValue = Nothing Then
-                            MessageBox.Show(MYLanguage.Str_SelectState1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            MessageBox.Show(MYLanguage.Str_SelectCountry1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Else
                             LoadCMBCtrl(sender, sender.text)
                             sender.ShowPopup

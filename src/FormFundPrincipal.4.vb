@@ -127,7 +127,7 @@ Partial Public Class FormFundPrincipal
                 ' Birth town depends only on the birth country. There is no birth state step.
                 Case "CMBBIRTHTOWN"
                     If CmbBirthCountry.EditValue = Nothing Then
-                        MessageBox.Show(MYLanguage.Str_SelectState1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        MessageBox.Show(MYLanguage.Str_SelectCountry1st, MYLanguage.Str_Invalid, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Exit Sub
                     End If
                     LoadCMBCtrl(sender, sender.text)
