@@ -20,7 +20,7 @@ Partial Public Class FormFundPrincipal
     ''' </summary>
     Private Sub LoadIndividual()
         Try
-            If (m_Code <> "" Or m_PrincipalCode <> " ") Then
+            If (m_Code <> "" Or m_PrincipalCode <> "") Then
                 Dim ModeID As Integer
                 If m_Code <> "" Then
                     DTIndividual = FendarenServices.SDFTranService.GetAmlaPrincipalByFundCode(m_Code)
