@@ -94,7 +94,7 @@ Partial Public Class FormFundPrincipal
 
             ' Only the focused row gets the lookup editor; other rows keep the default editor. The
             ' country list is fetched again each time this fires for that cell.
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = Me.GridView1.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = Me.GridView1.FocusedRowHandle Then
                 Me.cmbCountryIDIndividual.DataSource = UtilityService.GetLookUpData("qCountryID|CountryName", "aaAAACountrySdf", Nothing, Nothing, Nothing, Nothing)
                 ' Display and value members are the same, so the cell stores and shows the country
                 ' code, not the name.
@@ -104,7 +104,7 @@ Partial Public Class FormFundPrincipal
                 e.RepositoryItem = Me.cmbCountryIDIndividual
             End If
 
-            If e.Column.FieldName = "Reason" And e.RowHandle = Me.GridView1.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = Me.GridView1.FocusedRowHandle Then
 
                 Dim dtTransfer As New DataTable
                 dtTransfer.TableName = "dtTransfer"
@@ -215,7 +215,7 @@ Partial Public Class FormFundPrincipal
     Private Sub GridView3_CustomRowCellEdit(ByVal sender As Object, ByVal e As CustomRowCellEditEventArgs) Handles GridView3.CustomRowCellEdit
         Try
 
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = Me.GridView3.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = Me.GridView3.FocusedRowHandle Then
                 ' Same per-focused-row country lookup as the individual grid, on its own
                 ' repository item.
                 Me.cmbCountryIDJoint.DataSource = UtilityService.GetLookUpData("qCountryID|CountryName", "aaAAACountrySdf", Nothing, Nothing, Nothing, Nothing)
@@ -225,7 +225,7 @@ Partial Public Class FormFundPrincipal
                 e.RepositoryItem = Me.cmbCountryIDJoint
             End If
 
-            If e.Column.FieldName = "Reason" And e.RowHandle = Me.GridView3.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = Me.GridView3.FocusedRowHandle Then
 
                 Dim dtTransfer As New DataTable
                 dtTransfer.TableName = "dtTransfer"
