@@ -351,9 +351,9 @@ Partial Public Class FormFundPrincipal
 
     Private Sub GridView2_CustomRowCellEdit(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView2.CustomRowCellEdit
         Try
-            ' Only the cell whose row handle equals the focused data-source index gets the country
+            ' Only the cell in the focused row gets the country
             ' lookup. The list is fetched again on every call for that cell.
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView2.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView2.FocusedRowHandle Then
 
                 cmbCountryIDCP.DataSource = FendarenServices.UtilityService.GetLookUpData("qCountryID|CountryName", "aaAAACountrySdf", Nothing, Nothing, Nothing, Nothing)
                 cmbCountryIDCP.DisplayMember = "qCountryID"
@@ -364,7 +364,7 @@ Partial Public Class FormFundPrincipal
 
             ' The three reason codes are fixed here. Both value and display are the letter, so the
             ' grid stores only "A", "B" or "C".
-            If e.Column.FieldName = "Reason" And e.RowHandle = GridView2.GetFocusedDataSourceRowIndex() Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = GridView2.FocusedRowHandle Then
                 Dim dtTransfer As New DataTable
                 dtTransfer.TableName = "dtTransfer"
                 dtTransfer.Columns.Add("Reason")
