@@ -239,7 +239,7 @@ Public Class FormFundTagging
                 If list <> "" Then
                     list = list + ","
                 End If
-                list = list + "'" + DTListSelected.Item(i).Principal.ToString + "'"
+                list = list + "'" + DTListSelected.Item(i).Principal.ToString.Replace("'", "''") + "'"
             End If
         Next
         Return list
@@ -252,7 +252,8 @@ Public Class FormFundTagging
                 FendarenServiceRef.FendarenServices.SDFTranService.DeleteNUpdateAmlaTaggingByFundCode(DTListSelected, CmbFundCode.Text)
             End If
             MessageBox.Show("Amla Tagging Changes Saved.", "Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            ' Reloads both grids with the fund passed to the constructor.
+            ' Reloads both grids with the fund currently chosen in the combo.
+            m_FundCode = CmbFundCode.Text
             init()
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
