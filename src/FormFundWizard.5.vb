@@ -266,9 +266,9 @@ Partial Public Class FormFundWizard
             dtSysChargeFund = FendarenServices.SDFSystemService.GetChargeByFundCode(FundCode)
             For qR As Integer = 0 To dtSysChargeFund.Count - 1
                 For qCP = 0 To CmbCharges.Items.Count - 1
-                    ' This is a prefix match, not an equality test. A fund charge "MF" checks both
-                    ' the "MF" item and an "MFX" item.
-                    If CmbCharges.Items(qCP).Value.ToString.StartsWith(dtSysChargeFund(qR).qChargesType) Then
+                    ' This is an equality test. A fund charge "MF" checks only the "MF" item,
+                    ' not an "MFX" item.
+                    If CmbCharges.Items(qCP).Value.ToString = dtSysChargeFund(qR).qChargesType Then
                         CmbCharges.Items(qCP).CheckState = System.Windows.Forms.CheckState.Checked
                     End If
                 Next
