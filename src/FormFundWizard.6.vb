@@ -9,29 +9,39 @@ Partial Public Class FormFundWizard
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "  Wizard "
+    Private m_sNewFundSaved As String = ""
+    Private m_bNewFundLimitSaved As Boolean = False
     ''' <summary>
     ''' Saves every page of the wizard on Finish. Setting e.Cancel keeps the wizard open; the form
     ''' closes only after all steps below succeed.
     ''' </summary>
     Private Sub Wizard_FinishClick(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Wizard.FinishClick
         Try
-            ' These flags are only ever set to True here, so an unchecked box leaves whatever
-            ' value the flag already had.
+            ' Each flag follows its box, so an unchecked box clears a value set by an earlier
+            ' Finish.
             If chkLimitWiz.CheckState = CheckState.Checked Then
                 m_bCallLimitWiz = True
+            Else
+                m_bCallLimitWiz = False
             End If
 
             If chkVetoWiz.CheckState = CheckState.Checked Then
                 m_bCallVetoWiz = True
+            Else
+                m_bCallVetoWiz = False
             End If
 
             If chkRptAttWiz.CheckState = CheckState.Checked Then
                 m_bCallRptAttWiz = True
+            Else
+                m_bCallRptAttWiz = False
             End If
 
 
             If chkFundGrpWiz.CheckState = CheckState.Checked Then
                 m_bCallFundGrpWiz = True
+            Else
+                m_bCallFundGrpWiz = False
             End If
 
 
@@ -47,13 +57,13 @@ Partial Public Class FormFundWizard
             'Fund Profile
             Dim tblaaAAAFundSdf As New RS_SDFTran.dsSDFTran.aaAAAFundSdfDataTable
             Dim rowaaAAAFundSdf As RS_SDFTran.dsSDFTran.aaAAAFundSdfRow
-            ' An empty CurrentFundCode means a new fund; otherwise the stored row is loaded and
-            ' edited in place.
-            If CurrentFundCode = "" Then
+            ' An empty CurrentFundCode means a new fund, unless an earlier Finish already saved
+            ' it; otherwise the stored row is loaded and edited in place.
+            If CurrentFundCode = "" AndAlso m_sNewFundSaved = "" Then
                 rowaaAAAFundSdf = tblaaAAAFundSdf.NewaaAAAFundSdfRow
 
             Else
-                tblaaAAAFundSdf = FendarenServices.SDFTranService.GetFundByCode(CurrentFundCode)
+                tblaaAAAFundSdf = FendarenServices.SDFTranService.GetFundByCode(If(CurrentFundCode = "", m_sNewFundSaved, CurrentFundCode))
                 ' The fund being edited no longer exists, so the finish is cancelled before
                 ' anything is written.
                 If tblaaAAAFundSdf.Count = 0 Then
@@ -290,7 +300,7 @@ Partial Public Class FormFundWizard
 
             ' Only a new row is added; an edited row already belongs to the table returned by
             ' GetFundByCode, and adding it again would throw.
-            If CurrentFundCode = "" Then
+            If CurrentFundCode = "" AndAlso m_sNewFundSaved = "" Then
                 tblaaAAAFundSdf.Rows.Add(rowaaAAAFundSdf)
             End If
 
@@ -298,6 +308,7 @@ Partial Public Class FormFundWizard
             ' its code. If a later step throws, this row stays saved while the wizard remains
             ' open.
             FendarenServices.SDFTranService.UpdateFund(tblaaAAAFundSdf)
+            If CurrentFundCode = "" Then m_sNewFundSaved = rowaaAAAFundSdf.qFundCode
 
             SaveFundCharge()
 
@@ -348,7 +359,7 @@ Partial Public Class FormFundWizard
 
             '_Limit_FundLimitType
 
-            If CurrentFundCode = "" Then
+            If CurrentFundCode = "" AndAlso Not m_bNewFundLimitSaved Then
 
 
                 ' Only a new fund gets this default Cash limit, with maximum 1.0, minimum 0.0 and
@@ -383,6 +394,7 @@ Partial Public Class FormFundWizard
                 End With
 
                 FendarenServices.SDFComplianceService.Update_Limit_FundLimitType(tbl_Limit_FundLimitType)
+                m_bNewFundLimitSaved = True
             End If
 
             Dim tblaaAAAAddressSdf As New RS_SDFTran.dsSDFTran.aaAAAAddressSdfDataTable

@@ -21,15 +21,15 @@ Partial Public Class FormFundWizard
             Dim dsFundExtension As New RS_SDFTran.dsSDFTran.aaAAAFundSdfExtDataTable
             Dim drFundExtension As RS_SDFTran.dsSDFTran.aaAAAFundSdfExtRow
             ' In Visual Basic a Nothing string also equals "", so an unset code takes the new-row
-            ' path too.
-            If CurrentFundCode = "" Then
+            ' path too. A new fund saved by an earlier Finish is looked up like an edited one.
+            If CurrentFundCode = "" AndAlso m_sNewFundSaved = "" Then
 
                 drFundExtension = dsFundExtension.NewaaAAAFundSdfExtRow
                 drFundExtension.qFundCode = txtFundCode.Text
             Else
                 ' This replaces the empty local table, so the row-count check before saving sees
                 ' the loaded rows.
-                dsFundExtension = FendarenServices.SDFTranService.GetFundExtByCode(CurrentFundCode)
+                dsFundExtension = FendarenServices.SDFTranService.GetFundExtByCode(If(CurrentFundCode = "", m_sNewFundSaved, CurrentFundCode))
                 If dsFundExtension.Rows.Count > 0 Then
                     drFundExtension = dsFundExtension(0)
                 Else
