@@ -204,6 +204,7 @@ Public Class FormGENTrnListing
 
    Private Sub gcTrnList_DoubleClick(sender As Object, e As EventArgs) Handles gcTrnList.DoubleClick
       Try
+         If bRevFlag Then Exit Sub
          ' If no data row is focused, this is Nothing, and GetGENTrn then returns Nothing to the
          ' caller.
          DRTrn = gvTrnList.GetFocusedDataRow()
@@ -262,6 +263,7 @@ Public Class FormGENTrnListing
    Private Sub btnReverse_Click(sender As Object, e As EventArgs) Handles btnReverse.Click
       Dim dtTemp As New DataTable
       dtTemp = CType(gcTrnList.DataSource, DataTable)
+      If dtTemp Is Nothing Then Exit Sub
       ' Only ticked rows pass. Rows that held DBNull in Select count as unticked. ToTable copies
       ' just the filtered rows for the service call.
       dtTemp.DefaultView.RowFilter = "Select = True"
@@ -270,6 +272,8 @@ Public Class FormGENTrnListing
          ' After a successful reversal the grid is cleared and both dates are reset. The user must
          ' search again to see the updated list.
          Initialize()
+      Else
+         dtTemp.DefaultView.RowFilter = ""
       End If
    End Sub
 
