@@ -198,6 +198,7 @@ Public Class FormGLAssetFinGrpTag
                         SaveAll.Complete()
                     Catch ex As Exception
                         SaveAll.Dispose()
+                        If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
                     End Try
                 End Using
 
