@@ -124,6 +124,7 @@ Public Class FormGSTEdit
                 DT(0).KeyInDate = FendarenServiceRef.FendarenServices.UtilityService.g_dtSysNow
                 DT(0).KeyInBy = FendarenServiceRef.SecurityManager.CurrentUser.U_ID
             Else
+                DT.Clear()
                 Dim DTRow As FendarenServiceRef.RS_RadarPortFolio.DsProGenGST.aaAAAVATRateSdfRow = DT.NewaaAAAVATRateSdfRow
                 ' Each field must hold a value here. A Nothing EditValue makes ToString throw, the
                 ' exception goes to the policy handler, and the form stays open.
