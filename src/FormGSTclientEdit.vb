@@ -183,9 +183,9 @@ Public Class FormGSTclientEdit
         Try
 
             ' ✅ Update existing record
-            If Not M_bNewRecord Then
+            If Not M_bNewRecord AndAlso DT.Rows.Count > 0 Then
 
-                ' Edit mode relies on the constructor having loaded at least one row into DT.
+                ' Edit mode with a row already in DT updates that row in place.
                 DT.Item(0).GSTNo = Me.TxtGSTNo.EditValue
                 DT.Item(0).GSTRegoDate = Me.dtGSTRegoDate.EditValue
                 DT.Item(0).qClientType = Me.txtClientType.EditValue
@@ -196,6 +196,7 @@ Public Class FormGSTclientEdit
             Else
 
                 ' ✅ Add new record
+                DT.Clear()
                 Dim newRow As DsProGenGST.aaAAAGSTClientSdfRow = DT.NewaaAAAGSTClientSdfRow()
 
                 ' An empty code, GST number or client type leaves EditValue as Nothing, and
