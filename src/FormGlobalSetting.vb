@@ -28,6 +28,8 @@ Public Class FormGlobalSetting
 #End Region
 
 #Region "PRIVATE SUB"
+    Private m_SaveFailed As Boolean
+
     ''' <summary>
     ''' Reads one comma-separated integer from a tab Tag, such as "300,10". A non-numeric entry or
     ''' an out-of-range index throws.
@@ -138,10 +140,11 @@ Public Class FormGlobalSetting
                         tmpControl = New DateEdit
                         Try
                             ' If parsing fails, the user gets a message and the editor does not
-                            ' hold the stored date. SaveSetting later writes back whatever date
-                            ' the editor has.
+                            ' hold the stored date. The editor is left empty, and SaveSetting
+                            ' keeps the stored value while it stays empty.
                             CType(tmpControl, DateEdit).DateTime = Date.ParseExact(tmpSettingDataTable(i).S_Value, g_DefaultDateFormatString, New CultureInfo(g_DefaultLocalization))
                         Catch ex As Exception
+                            CType(tmpControl, DateEdit).EditValue = Nothing
                             MessageBox.Show(MYLanguage.Str_ErrorLoadDateFormat)
                         End Try
 
@@ -207,6 +210,8 @@ Public Class FormGlobalSetting
                         tmpControl = New ButtonEdit
                         CType(tmpControl, ButtonEdit).Text = tmpSettingDataTable(i).S_Value
                         AddHandler CType(tmpControl, ButtonEdit).ButtonClick, AddressOf FolderBrowserHandler
+                    Case Else
+                        Continue For
                 End Select
 
                 ' ** Check Caption Line
@@ -253,9 +258,10 @@ Public Class FormGlobalSetting
                 tmpTabPage.Controls.Add(tmpControl)
 
                 ' ** Update Tab Tag
-                tmpHeight = 2
+                tmpHeight += 2
                 ' Each row advances the cursor by 27. For example, "300,10" becomes "300,37".
                 SetValue(tmpTabPage.Tag, 1, GetValue(tmpTabPage.Tag.ToString, 1) + 25 + tmpHeight)
+                tmpHeight = 0
 
                 ' ** Check if need to add PutLineAfter
                 If tmpSettingDataTable(i).S_PutLineAfter = 1 Then
@@ -295,6 +301,7 @@ Public Class FormGlobalSetting
 
     Private Sub SaveSetting()
         Try
+            m_SaveFailed = False
             ' ** Get Setting Data
             Dim tmpSettingDataTable As New RS_Setting.dsClSetting._SettingDataTable
             ' The settings are fetched again here instead of reusing the loaded table. Each row
@@ -323,6 +330,7 @@ Public Class FormGlobalSetting
                     Case 4 ' ** DATETIME
                         ' Dates are saved with g_DefaultDateFormatString, the same format that
                         ' ParseExact expects on load.
+                        If CType(tmpTabPage.Controls.Item(tmpCtrlName), DateEdit).EditValue Is Nothing Then Continue For
                         tmpSettingDataTable(i).S_Value = Format(CType(tmpTabPage.Controls.Item(tmpCtrlName), DateEdit).DateTime, g_DefaultDateFormatString)
                     Case 5 ' ** FILE PATH
                         tmpSettingDataTable(i).S_Value = CType(tmpTabPage.Controls.Item(tmpCtrlName), ButtonEdit).Text
@@ -343,6 +351,7 @@ Public Class FormGlobalSetting
             ' ** Save data setting
             FendarenServices.SettingService.UpdateSettingByType("GLOBAL", tmpSettingDataTable)
         Catch ex As Exception
+            m_SaveFailed = True
             ' The cursor is restored before the exception policy runs, because it may rethrow.
             Me.Cursor = Cursors.Default
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -357,6 +366,7 @@ Public Class FormGlobalSetting
             If MessageBox.Show(MYLanguage.Str_AreYouSureSave, MYLanguage.Hdr_Save, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 ' ** SAVE GLOBAL SETTING
                 SaveSetting()
+                If m_SaveFailed Then Exit Sub
                 MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' The form closes only after SaveSetting returns. A save that fails skips Close,
                 ' so the dialog stays open.
