@@ -297,9 +297,10 @@ Public Class FormIRSCashFlow
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
         Try
-            ' This returns the screen to IRS. The change handler resets the filters and the grid
-            ' when the index actually changes.
+            ' This returns the screen to IRS. The filters and the grid are reset even when the
+            ' index is already 0, since no change event fires then.
             cmbIRSType.SelectedIndex = 0
+            Initialise()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
