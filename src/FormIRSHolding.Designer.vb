@@ -234,7 +234,7 @@ Partial Class FormIRSHolding
         'gccFloatRate
         '
         Me.gccFloatRate.Caption = "gccFloatRate"
-        Me.gccFloatRate.DisplayFormat.FormatString = "#,##0.00%;(#,##0.00)%;0.00#"
+        Me.gccFloatRate.DisplayFormat.FormatString = "#,##0.00%;(#,##0.00)%;0.00%"
         Me.gccFloatRate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.gccFloatRate.FieldName = "PurchaseYTM"
         Me.gccFloatRate.Name = "gccFloatRate"
