@@ -387,6 +387,8 @@ Partial Class FormIRSTrnListing
         Me.gccLFloatRate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.gccLFloatRate.FieldName = "TranYTM"
         Me.gccLFloatRate.Name = "gccLFloatRate"
+        Me.gccLFloatRate.OptionsColumn.AllowEdit = False
+        Me.gccLFloatRate.OptionsColumn.ReadOnly = True
         Me.gccLFloatRate.Visible = True
         Me.gccLFloatRate.VisibleIndex = 18
         '
