@@ -333,10 +333,12 @@ Public Class FormIRSTrnListing
             ' Only rows ticked True are copied. Rows left at the default False, or with a null
             ' value, are excluded.
             DTTemp.DefaultView.RowFilter = "Select = True"
+            Dim DTSelected As DataTable = DTTemp.DefaultView.ToTable
+            DTTemp.DefaultView.RowFilter = ""
 
             ' The dates go through as EditValue, so a cleared editor passes Nothing. The check box
             ' goes through as its CheckState, not as a Boolean.
-            If FendarenServices.RadarPortFolioService.ReverseIRSEvent(DTTemp.DefaultView.ToTable, dtpRevAccDate.EditValue, dtpRevDate.EditValue, chkReverseAll.CheckState) Then
+            If FendarenServices.RadarPortFolioService.ReverseIRSEvent(DTSelected, dtpRevAccDate.EditValue, dtpRevDate.EditValue, chkReverseAll.CheckState) Then
                 MessageBox.Show(String.Format(MYLanguage.Str_IRSReverseMsg, sIRSType), MYLanguage.Hdr_Reversal, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' On success the grid is cleared and the dates are reset. The user must list again
                 ' to see the current deals.
