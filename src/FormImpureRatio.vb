@@ -304,11 +304,11 @@ Public Class FormImpureRatio
                         bAllAccept = False
 
                     End If
-                    If FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qStockCode", "aaAAASecuritySdf", "qStockCode", xlApp.Range("B" & iRow).Value.ToString, "") = "0" Then
+                    If FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qStockCode", "aaAAASecuritySdf", "qStockCode", Convert.ToString(xlApp.Range("B" & iRow).Value), "") = "0" Then
                         If strStockCode = "" Then
-                            strStockCode = xlApp.Range("B" & iRow).Value.ToString
+                            strStockCode = Convert.ToString(xlApp.Range("B" & iRow).Value)
                         Else
-                            strStockCode = strStockCode & ", " & xlApp.Range("B" & iRow).Value.ToString
+                            strStockCode = strStockCode & ", " & Convert.ToString(xlApp.Range("B" & iRow).Value)
                         End If
 
                         bAllAccept = False
@@ -389,10 +389,12 @@ Public Class FormImpureRatio
                 CType(GridControl1.FocusedView, GridView).BestFitColumns()
             End If
         Catch ex As Exception
-            If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
+            If xlApp IsNot Nothing Then
                 xlApp.Workbooks.Close()
                 xlApp.Quit()
                 CloseExcelApp()
+            End If
+            If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
                 Throw
             End If
         End Try
@@ -408,6 +410,7 @@ Public Class FormImpureRatio
         GC.WaitForPendingFinalizers()
         System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
         System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
+        xlApp = Nothing
     End Sub
 
     ''' <summary>
