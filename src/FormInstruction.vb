@@ -252,8 +252,8 @@ Public Class FormInstruction
             Me.CmbTranType.SelectedIndex = 0
             Me.TxtPenang.Text = ""
             Me.TxtTempatan.Text = ""
-            ' No validation rule covers the settlement date. An empty date reaches CDate at save
-            ' and raises there, before any row is built or saved.
+            ' No validation rule covers the settlement date. An empty date is refused at save,
+            ' before any row is built or saved.
             Me.dtSettleDate.Text = ""
             Me.TxtCurrency.Text = ""
             Me.txtCPAcc.Text = ""
@@ -296,6 +296,11 @@ Public Class FormInstruction
             ' and channel, plus quantity and price greater than 0. The counterparty is optional
             ' and falls back to "N/A" below.
             If Me.dvp_Data.Validate Then
+                If Me.dtSettleDate.Text = "" Then
+                    MessageBox.Show(MYLanguage.Lbl_SettlementDate, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Me.dtSettleDate.Focus()
+                    Return
+                End If
                 Dim m_sApproverMailAddress As String = FendarenServices.UtilityService.GetDesc("Email", "aaAAARepresentativeSdf", "qRepresentativeID", Me.CmbPCM.Text, "")
                 Dim m_FoAAAInstructionTrnDataTable As New RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnDataTable
                 Dim m_FoAAAInstructionTrnDataRow As RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnRow
