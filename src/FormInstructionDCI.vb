@@ -45,7 +45,7 @@ Public Class FormInstructionDCI
         TxtStrikeRate.SuperTip = GetSuperTips(MYLanguage.Stt_StrikeRate, MYLanguage.Stc_StrikeRate)
         calcYield.SuperTip = GetSuperTips(MYLanguage.Stt_YieldToClient, MYLanguage.Stc_YieldToClient)
         BtnSave.SuperTip = GetSuperTips(MYLanguage.Stt_Save, MYLanguage.Stc_Save)
-        mmRemark.SuperTip = GetSuperTips(MYLanguage.Stt_Remarks, MYLanguage.Stt_Remarks)
+        mmRemark.SuperTip = GetSuperTips(MYLanguage.Stt_Remarks, MYLanguage.Stc_Remarks)
 
     End Sub
 
@@ -141,8 +141,8 @@ Public Class FormInstructionDCI
             TxtPenang.Text = ""
             TxtTempatan.Text = ""
             ' Needs TxtDateTime already set above. The settle date comes from that trade date, an
-            ' offset of 2 and the company's country, looked up by g_CurrentCompanyID. It is
-            ' computed only here, not on each tick.
+            ' offset of 2 and the company's country, looked up by g_CurrentCompanyID. A tick
+            ' recomputes it only when the trade date moves to another day.
             dtSettleDate.Text = FendarenServices.UtilityService.GetWorkDay(CDate(TxtDateTime.Text), 2, FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAACompanySdf", "qCompanyID", g_CurrentCompanyID, ""))
             TxtAltCurrency.Text = ""
             TxtTenor.Text = ""
@@ -161,7 +161,11 @@ Public Class FormInstructionDCI
     ''' </summary>
     Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
         Try
+            Dim dPrevTrade As Date = CDate(TxtDateTime.Text)
             TxtDateTime.Text = Now.ToString()
+            If dPrevTrade.Date <> CDate(TxtDateTime.Text).Date Then
+                dtSettleDate.Text = FendarenServices.UtilityService.GetWorkDay(CDate(TxtDateTime.Text), 2, FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAACompanySdf", "qCompanyID", g_CurrentCompanyID, ""))
+            End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -278,7 +282,7 @@ Public Class FormInstructionDCI
                 dRowInstructionTrn.qRepresentativeID = Me.CmbPCM.Text
                 dRowInstructionTrn.qProductType = "DCI"
                 ' TradeDate is parsed back from the displayed clock text, so it is the time of the
-                ' last timer tick. It is not the load time that the settle date was derived from.
+                ' last timer tick. The settle date is derived from the same day's trade date.
                 dRowInstructionTrn.TradeDate = CDate(Me.TxtDateTime.Text)
                 dRowInstructionTrn.SettleDate = CDate(Me.dtSettleDate.Text)
                 dRowInstructionTrn.qFundCode = Me.CmbClientCode.Text
