@@ -17,7 +17,7 @@ Public Class FormInstructionLastDonePrice
     End Sub
 
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
-        m_dLastDonePrice = CDbl(txtLastDonePrice.Text)
+        If Not Double.TryParse(txtLastDonePrice.Text, m_dLastDonePrice) Then Exit Sub
         Me.Close()
     End Sub
 
