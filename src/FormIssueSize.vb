@@ -346,10 +346,10 @@ Public Class FormIssueSize
                 ' deleted rows are skipped.
                 If DTIssueSize.Item(i).RowState = DataRowState.Deleted Then Continue For
 
-                ' Only rows outside the searched range are checked against the server, since rows
-                ' inside it are treated as part of the loaded data. The comparison includes the
-                ' time of day on the date pickers.
-                If DTIssueSize.Item(i).HistoryDate > dtpEndDate.DateTime Or DTIssueSize.Item(i).HistoryDate < dtpStartDate.DateTime Then
+                ' Newly added rows and rows outside the searched range are checked against the
+                ' server, since loaded rows inside it are part of the loaded data. The comparison
+                ' includes the time of day on the date pickers.
+                If DTIssueSize.Item(i).RowState = DataRowState.Added Or DTIssueSize.Item(i).HistoryDate > dtpEndDate.DateTime Or DTIssueSize.Item(i).HistoryDate < dtpStartDate.DateTime Then
                     dtExistingIssueSize = FendarenServices.SDFCPService.GetSelectedIssueSize(DTIssueSize.Item(i).qStockCode, DTIssueSize.Item(i).HistoryDate, DTIssueSize.Item(i).HistoryDate)
 
                     If dtExistingIssueSize.Rows.Count > 0 Then
@@ -361,7 +361,7 @@ Public Class FormIssueSize
 
             If Checkduplicate = False Then
 
-                ' Yes deletes the server records for every live row, not only the ones listed. No
+                ' Yes deletes the server records for every added row, not only the ones listed. No
                 ' leaves the result False, so nothing is saved.
                 If MessageBox.Show(MYLanguage.Str_ExistingDataDetected + ". " + MYLanguage.Str_AreYouSureSave + vbCr & vbCr & msg + vbCr, MYLanguage.Str_RecordExist, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     EliminateDuplicate()
@@ -380,11 +380,11 @@ Public Class FormIssueSize
         Try
             Dim dtExistingIssueSize As New aaAAAIssueSizeSdfDataTable
 
-            ' Each deletion is sent to the server immediately, one lookup per live row. The
+            ' Each deletion is sent to the server immediately, one lookup per added row. The
             ' deletions are not undone if the later save fails or is cancelled.
             For i = 0 To DTIssueSize.Rows.Count - 1
 
-                If DTIssueSize.Item(i).RowState = DataRowState.Deleted Then Continue For
+                If DTIssueSize.Item(i).RowState <> DataRowState.Added Then Continue For
 
                 dtExistingIssueSize = FendarenServices.SDFCPService.GetSelectedIssueSize(DTIssueSize.Item(i).qStockCode, DTIssueSize.Item(i).HistoryDate, DTIssueSize.Item(i).HistoryDate)
                 If dtExistingIssueSize.Rows.Count > 0 Then
