@@ -243,11 +243,12 @@ Public Class FormLNKFoTrnListing
     End Function
 
     ''' <summary>
-    ''' This handler closes with the focused order ID and has no check for "LM" rows, unlike
-    ''' gvDCIFoTrnList_DoubleClick.
+    ''' This handler closes with the focused order ID and, like gvDCIFoTrnList_DoubleClick, skips
+    ''' "LM" rows.
     ''' </summary>
     Private Sub gcDCIFoTrnList_DoubleClick(sender As Object, e As EventArgs) Handles gcDCIFoTrnList.DoubleClick
         Try
+            If gvDCIFoTrnList.GetFocusedRowCellValue(gccTrnCode) = "LM" Then Exit Sub
 
             sOrderID = gvDCIFoTrnList.GetFocusedRowCellValue(gccOrderID)
             Me.Close()
@@ -515,6 +516,7 @@ Public Class FormLNKFoTrnListing
                 FCP.ProductType = "DCI"
                 FCP.ShowDialog()
                 nLast = FCP.Get_Result
+                FCP.Dispose()
                 For I As Integer = 0 To DTGroupDCIList.Rows.Count - 1
                     With gvDCIFoTrnList
                         ' Each transaction is saved with status "C". The price is entered as a
