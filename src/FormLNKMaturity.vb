@@ -44,6 +44,8 @@ Public Class FormLNKMaturity
             dtpMatSettDate.Visible = False
             lblMatureSettDate.Visible = False
         End If
+        Call ApplyUIText()
+        LoadData()
     End Sub
     Private Sub Init()
         Call cmbFundCode.SetMyValue("")
@@ -239,6 +241,7 @@ Public Class FormLNKMaturity
 
             Dim dt2 As New DataTable
             dt2 = DT.DefaultView.ToTable()
+            DT.DefaultView.RowFilter = ""
             If m_bFo = False Then
                 If MessageBox.Show("Confirm Generate " + m_sDerType + " Maturity? Pleae ensure Maturity Accounting Date is SET correctly.", MYLanguage.Str_Confirmation, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     ' Init runs only when the service returns True; otherwise the grid and dates
