@@ -99,6 +99,9 @@ Public Class FormLimitApproval
                             v_dsLAL(0).ActiveFlag = IIf(ChkActive.CheckState = CheckState.Checked, True, False)
                             v_dsLAL(0).KeyInDate = FendarenServiceRef.FendarenServices.UtilityService.g_dtSysNow
                             v_dsLAL(0).KeyInBy = FendarenServiceRef.SecurityManager.CurrentUser.U_ID
+                        Else
+                            MessageBox.Show(MYLanguage.Str_NoRecordFound, MYLanguage.Str_Save, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            Exit Sub
                         End If
                     Else
                         ' In new mode, class and company come from the controls; in edit mode they
