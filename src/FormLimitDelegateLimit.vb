@@ -12,9 +12,9 @@ Public Class FormLimitDelegateLimit
     ''' </summary>
     Dim m_sType As String = ""
     ''' <summary>
-    ''' Upper bound for the amount. It starts at 0 and changes only when an approval limit is found
-    ''' and no delegation already exists, so it can keep a value from an earlier class or company
-    ''' choice.
+    ''' Upper bound for the amount. It starts at 0, takes the approval limit when one is found and
+    ''' no delegation already exists, and returns to 0 otherwise. An edited record's bound is at
+    ''' least its stored amount.
     ''' </summary>
     Dim m_DefaultLimit As Double = 0
     Dim m_BizDat As Date
@@ -118,6 +118,7 @@ Public Class FormLimitDelegateLimit
                     ' The stored amount is therefore assigned after them, on the next lines.
                     CmbCAClass.SelectedText = v_dtLimit_Delegation(0).ComplianceAssetClass
                     CmbCompany.SetMyValue(v_dtLimit_Delegation(0).qCompanyID)
+                    If m_DefaultLimit < v_dtLimit_Delegation(0).DelegationAmt Then m_DefaultLimit = v_dtLimit_Delegation(0).DelegationAmt
                     TxtLimit.Text = v_dtLimit_Delegation(0).DelegationAmt
                 End If
             End If
@@ -268,6 +269,7 @@ Public Class FormLimitDelegateLimit
                     If v_blnLimitDetected = True Then
                         ' An amount of 0 fails the DvpSave rule that the amount be above 0, so a
                         ' second delegation for the same scope cannot be saved.
+                        m_DefaultLimit = 0
                         TxtLimit.Text = 0
                     Else
                         m_DefaultLimit = v_dtLimit_ApprovalLimit(0).ApprovalLimit
@@ -276,6 +278,7 @@ Public Class FormLimitDelegateLimit
                 Else
                     ' Without an approval limit for this class and company the amount is 0, which
                     ' blocks saving for the same reason.
+                    m_DefaultLimit = 0
                     TxtLimit.Text = 0
                 End If
             End If
