@@ -50,6 +50,7 @@ Public Class FormLimitDelegateLimitList
             ' The same dialog edits when given an id; an empty id is passed here.
             frmDL.Set_Parameters("APPROVAL", "")
             frmDL.ShowDialog()
+            frmDL.Dispose()
 
             ' The dialog result is not checked, so the grid reloads even when the dialog is
             ' cancelled.
@@ -158,6 +159,7 @@ Public Class FormLimitDelegateLimitList
 
                 frmDL.Set_Parameters("APPROVAL", v_QDELID)
                 frmDL.ShowDialog()
+                frmDL.Dispose()
 
                 LoadGrid()
             End If
@@ -186,6 +188,7 @@ Public Class FormLimitDelegateLimitList
 
                 frmDL.Set_Parameters("APPROVAL", v_QDELID)
                 frmDL.ShowDialog()
+                frmDL.Dispose()
 
                 LoadGrid()
             End If
