@@ -117,7 +117,7 @@ Public Class FormLimitTenor
           End If
         End If
       Else
-        LblTitle.Text = MYLanguage.Str_TransactionLimitFor & M_Fund
+        LblTitle.Text = MYLanguage.Str_TenorLimitForFund & M_Fund
       End If
     Catch ex As Exception
 
