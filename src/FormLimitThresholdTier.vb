@@ -75,6 +75,7 @@ Public Class FormLimitThresholdTier
                     With New FormLimitThresholdTierDetails
                         .Set_Parameter(Str_ID)
                         .ShowDialog()
+                        .Dispose()
                         ' The grid reloads however the dialog closes, so any saved change appears.
                         LoadGrid()
                     End With
@@ -93,6 +94,7 @@ Public Class FormLimitThresholdTier
             With New FormLimitThresholdTierDetails
                 ' Without Set_Parameter the details form gets no tier ID.
                 .ShowDialog()
+                .Dispose()
                 LoadGrid()
             End With
 
