@@ -4,6 +4,7 @@ Imports FendarenServiceRef.RS_SDFCompliance.dsSDFCompliance
 
 Public Class FormLimitThresholdTierDetails
     Private m_sTierID As String = ""
+    Private m_bLookupFailed As Boolean = False
     ''' <summary>
     ''' Call before the form loads; an empty identifier leaves the fields blank for a new tier.
     ''' </summary>
@@ -40,6 +41,7 @@ Public Class FormLimitThresholdTierDetails
                     ' back to the row that was loaded.
                     TxtTierID.Enabled = False
                     TxtAmount.Text = dtTierDetails(0).Amount
+                    TxtAmount_EditValueChanged(TxtAmount, EventArgs.Empty)
                     ChkTriggered.Checked = dtTierDetails(0).TriggerFlag
                     ChkActive.Checked = dtTierDetails(0).ActiveFlag
                 End If
@@ -49,11 +51,11 @@ Public Class FormLimitThresholdTierDetails
         End Try
     End Sub
 
-    Private Sub TxtAmount_EditValueChanged(sender As Object, e As EventArgs) Handles TxtAmount.EditValueChanged
+    Private Sub TxtAmount_EditValueChanged(sender As Object, e As EventArgs) Handles TxtAmount.Leave
         Try
             If TxtAmount.Text.Length > 0 Then
-                ' Setting Text raises this event again, but the second pass gives back the same
-                ' string. For example, "1234.5" becomes "1,234.50" under an en-US culture.
+                ' This runs when the box loses focus, so typing is not reformatted mid-entry.
+                ' For example, "1234.5" becomes "1,234.50" under an en-US culture.
                 TxtAmount.Text = FormatNumber(TxtAmount.Text, 2, TriState.False, TriState.UseDefault, TriState.True)
             End If
         Catch ex As Exception
@@ -98,7 +100,7 @@ Public Class FormLimitThresholdTierDetails
                         FendarenServices.SDFComplianceService.UpdateaaAAAThresholdTierSdf(dtTierDetails)
                         MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Me.Close()
-                    Else
+                    ElseIf Not m_bLookupFailed Then
                         MessageBox.Show(MYLanguage.Str_RecordExist, MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 End If
@@ -108,12 +110,14 @@ Public Class FormLimitThresholdTierDetails
         End Try
     End Sub
     Private Function ValidationBeforeSave() As Boolean
+        m_bLookupFailed = False
         Try
             Dim dtExist As New dsSDFCompliance.aaAAAThresholdTierSdfDataTable
             dtExist = FendarenServices.SDFComplianceService.GetaaAAAThresholdTierSdfByTierID(TxtTierID.Text)
             ' Any existing row with this identifier blocks the insert.
             If dtExist.Rows.Count > 0 Then Return False Else Return True
         Catch ex As Exception
+            m_bLookupFailed = True
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Function
