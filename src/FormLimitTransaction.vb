@@ -230,8 +230,7 @@ Public Class FormLimitTransaction
     End Sub
     ''' <summary>
     ''' True when no stored row exists for the user and the on-screen class and type. If the call
-    ''' fails and the policy swallows the exception, the function returns False, and the save is
-    ''' refused as a duplicate.
+    ''' fails, the exception passes to the caller, whose handler applies the presentation policy.
     ''' </summary>
     Private Function ValidationBeforeSave() As Boolean
         Try
@@ -243,7 +242,7 @@ Public Class FormLimitTransaction
                 Return True
             End If
         Catch ex As System.Exception
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+            Throw
         End Try
     End Function
 
