@@ -170,6 +170,7 @@ Public Class FormLimitType
     Private Sub FormFundLimitType_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
+            ApplyUIText()
             ' An empty code means a new record: the mode radio stays enabled and nothing is
             ' loaded. With a code, mode and code are locked so the save looks up the same key that
             ' was loaded.
@@ -434,7 +435,7 @@ Public Class FormLimitType
     Private Sub CmbDenominator_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbDenominator.SelectedIndexChanged
 
         Try
-            If CmbDenominator.SelectedText = "USER_DEFINE_VALUE" Then
+            If CmbDenominator.Text = "USER_DEFINE_VALUE" Then
                 TxtDenoUDV.Enabled = True
             Else
                 ' The disabled field is set to 0 so it still passes its IsNotBlank rule and CDbl
