@@ -234,6 +234,7 @@ Partial Public Class FormLimitWizard
                 frmx.Set_FundCode(CmbStep2.Text)
                 frmx.Set_LimitType(FundLimitTypeCode)
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadGridLimitFund()
             End If
         Catch ex As Exception
@@ -254,6 +255,7 @@ Partial Public Class FormLimitWizard
                 frmx.Set_FundGrpCode(CmbStep2.Text)
                 frmx.Set_LimitType(FundGrpLimitTypeCode)
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadGridLimitFundGrp()
             End If
         Catch ex As Exception
@@ -279,6 +281,7 @@ Partial Public Class FormLimitWizard
                 frmx.Set_Code(LimitTypeCode)
                 frmx.Set_LimitType(CmbStep2.Text)
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadGridLimitType()
             End If
         Catch ex As Exception
@@ -304,6 +307,7 @@ Partial Public Class FormLimitWizard
                 frmx.Set_LimitType(LimitStockCode)
                 frmx.Set_Attribute(LimitAttributeCode)
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadGridLimitSecurity()
             End If
         Catch ex As Exception
@@ -330,6 +334,7 @@ Partial Public Class FormLimitWizard
                 frmx.Set_UserID(UserID)
                 frmx.Set_Type(LimitType)
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadGridTransactionLimit()
             End If
         Catch ex As Exception
@@ -349,6 +354,7 @@ Partial Public Class FormLimitWizard
                 Dim frmx As FormLimitPrice = New FormLimitPrice
                 frmx.Set_StockCode(Stock)
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadGridPriceLimit()
             End If
         Catch ex As Exception
@@ -371,6 +377,7 @@ Partial Public Class FormLimitWizard
             Dim frmx As FormLimitApproval = New FormLimitApproval
             frmx.Set_Parameter(OpCode, ApprovalType, ApprovalLevel)
             frmx.ShowDialog()
+            frmx.Dispose()
             LoadGridLimitApproval()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -390,6 +397,7 @@ Partial Public Class FormLimitWizard
                 frmx.Set_ProductType(ProductType)
                 frmx.Set_Fund(CmbStep2.Text)
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadGridTenorLimit()
             End If
         Catch ex As Exception
@@ -412,6 +420,7 @@ Partial Public Class FormLimitWizard
                 frmx.Set_Email(EmailRecipient)
                 frmx.Set_AlertType("DT")
                 frmx.ShowDialog()
+                frmx.Dispose()
                 LoadEmailAlertList()
             End If
         Catch ex As Exception
