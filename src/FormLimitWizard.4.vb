@@ -255,9 +255,10 @@ Partial Public Class FormLimitWizard
     ''' </summary>
     Private Sub BtnLFNew_Click(sender As Object, e As EventArgs) Handles BtnLFNew.Click
         Try
-            Dim frm As New FormFundLimitType
-            frm.Set_FundCode(CmbStep2.Text)
-            frm.ShowDialog()
+            Using frm As New FormFundLimitType
+                frm.Set_FundCode(CmbStep2.Text)
+                frm.ShowDialog()
+            End Using
             LoadGridLimitFund()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -388,11 +389,12 @@ Partial Public Class FormLimitWizard
     End Sub
     Private Sub BtnLFGNew_Click(sender As Object, e As EventArgs) Handles BtnLFGNew.Click
         Try
-            Dim frm As New FormFundGrpLimitType
-            ' The dialog is preset with the current CmbStep2 text as the fund group code. The grid
-            ' is reloaded after the dialog closes, whatever the result.
-            frm.Set_FundGrpCode(CmbStep2.Text)
-            frm.ShowDialog()
+            Using frm As New FormFundGrpLimitType
+                ' The dialog is preset with the current CmbStep2 text as the fund group code. The grid
+                ' is reloaded after the dialog closes, whatever the result.
+                frm.Set_FundGrpCode(CmbStep2.Text)
+                frm.ShowDialog()
+            End Using
             LoadGridLimitFundGrp()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
