@@ -45,10 +45,11 @@ Partial Public Class FormOnePortFolioMain
 
     Private Sub BtnBlackOutVetoListUpload_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnBlackOutVetoListUpload.ItemClick
         Try
-            Dim f As New FormBlackOutUpload
-            ' ShowDialog is modal. The ribbon stays blocked until this form is closed, and any
-            ' error inside the dialog reaches the Catch below.
-            f.ShowDialog()
+            Using f As New FormBlackOutUpload
+                ' ShowDialog is modal. The ribbon stays blocked until this form is closed, and any
+                ' error inside the dialog reaches the Catch below.
+                f.ShowDialog()
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -200,10 +201,11 @@ Partial Public Class FormOnePortFolioMain
 
     Private Sub BtnUpdBPAMBondRtg_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnUpdBPAMBondRtg.ItemClick
         Try
-            Dim FormBPAMBondRating As New FormBPAMBondRating
-            ' This is modal like the blackout upload dialog. The click handler does not return
-            ' until the user closes the form.
-            FormBPAMBondRating.ShowDialog()
+            Using FormBPAMBondRating As New FormBPAMBondRating
+                ' This is modal like the blackout upload dialog. The click handler does not return
+                ' until the user closes the form.
+                FormBPAMBondRating.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
