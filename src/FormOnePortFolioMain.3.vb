@@ -57,11 +57,12 @@ Partial Public Class FormOnePortFolioMain
 
 	Private Sub BtnRPSetSysSps_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPSetSysSps.ItemClick
 		Try
-			Dim oForm As New FormSecurityPolicy
+			Using oForm As New FormSecurityPolicy
 			' ShowDialog keeps the handler on this line until FormSecurityPolicy closes, and the
 			' form is modal over the main window. Only one copy can be open through this button at
 			' a time.
 			oForm.ShowDialog()
+			End Using
 		Catch ex As Exception
 			If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
 				Throw
@@ -168,10 +169,11 @@ Partial Public Class FormOnePortFolioMain
 
 	Private Sub BtnRPSetSysGlobalSetting_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPSetSysGlobalSetting.ItemClick
 		Try
-			Dim f As New FormGlobalSetting()
+			Using f As New FormGlobalSetting()
 			' Modal, like the security policy form: the handler waits here until FormGlobalSetting
 			' closes.
 			f.ShowDialog()
+			End Using
 		Catch ex As Exception
 			If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
 				Throw
@@ -266,10 +268,11 @@ Partial Public Class FormOnePortFolioMain
 
 	Private Sub BtnRPLimitScreen_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPLimitScreen.ItemClick
 		Try
-			Dim f As New FormLimitWizard()
+			Using f As New FormLimitWizard()
 			' Modal: the handler waits here until the limit wizard closes. Because of that,
 			' exceptions thrown while the dialog is being shown still reach this Catch.
 			f.ShowDialog()
+			End Using
 		Catch ex As Exception
 			If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
 				Throw
@@ -381,9 +384,10 @@ Partial Public Class FormOnePortFolioMain
 
     Private Sub BtnRPSetSysReportAttWiz_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPSetSysReportAttWiz.ItemClick
         Try
-            Dim oForm As New FormReportAttributeWizard
+            Using oForm As New FormReportAttributeWizard
             ' Modal wizard. The handler waits until it closes.
             oForm.ShowDialog()
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
