@@ -131,8 +131,9 @@ Partial Public Class FormOnePortFolioMain
     Private Sub BtnUploadFile_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Btn3rdUploadFile.ItemClick
         Try
 
-            Dim frm As New Form3rdUploadFileGeneration
-            frm.ShowDialog()
+            Using frm As New Form3rdUploadFileGeneration
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
