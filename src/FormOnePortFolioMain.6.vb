@@ -205,7 +205,9 @@ Partial Public Class FormOnePortFolioMain
             Dim frmSDFTenant As FormCounterParty
             frmSDFTenant = New FormCounterParty
             ' ShowDialog blocks this handler until the tenant dialog is closed.
-            frmSDFTenant.ShowDialog()
+            Using frmSDFTenant
+                frmSDFTenant.ShowDialog()
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -255,9 +257,10 @@ Partial Public Class FormOnePortFolioMain
     ''' runs.
     ''' </summary>
     Private Sub BtnRPBEQTInstruction_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim EQTInstruction As New FormInstruction
-        EQTInstruction.ProductType = "EQT"
-        EQTInstruction.ShowDialog()
+        Using EQTInstruction As New FormInstruction
+            EQTInstruction.ProductType = "EQT"
+            EQTInstruction.ShowDialog()
+        End Using
     End Sub
 
     Private Sub BtnRPBBondOrder_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPBBondOrder.ItemClick
@@ -419,9 +422,10 @@ Partial Public Class FormOnePortFolioMain
             ' rethrow is caught by the outer block and goes through PresentationPolicy a second
             ' time, so it reaches the caller only if both calls return True.
             Try
-                Dim DisInstruction As New FormInstructionList
-                DisInstruction.setProductType("DIS")
-                DisInstruction.ShowDialog()
+                Using DisInstruction As New FormInstructionList
+                    DisInstruction.setProductType("DIS")
+                    DisInstruction.ShowDialog()
+                End Using
             Catch ex As Exception
                 If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                     Throw
@@ -533,8 +537,9 @@ Partial Public Class FormOnePortFolioMain
 
     Private Sub BtnInflationIndex_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnInflationIndex.ItemClick
         Try
-            Dim frm As New FormBNDInflationIndex
-            frm.ShowDialog()
+            Using frm As New FormBNDInflationIndex
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -544,8 +549,9 @@ Partial Public Class FormOnePortFolioMain
 
     Private Sub BtnRPIssueSize_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPIssueSize.ItemClick
         Try
-            Dim frm As New FormIssueSize
-            frm.ShowDialog()
+            Using frm As New FormIssueSize
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -608,8 +614,9 @@ Partial Public Class FormOnePortFolioMain
     End Sub
     Private Sub BtnRPBenchmarkRate_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPBenchmarkRate.ItemClick
         Try
-            Dim frmbenchmarkRate = New FormBenchmarkRate
-            frmbenchmarkRate.ShowDialog()
+            Using frmbenchmarkRate = New FormBenchmarkRate
+                frmbenchmarkRate.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
