@@ -66,11 +66,12 @@ Partial Public Class FormOnePortFolioMain
 
     Private Sub BtnRuUTFProcessSeq_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnRuUTFProcessSeq.ItemClick
         Try
-            Dim frmSeq As New FormSDFProcessSequence
+            Using frmSeq As New FormSDFProcessSequence
             ' ShowDialog is modal, so the main window does not take input until
             ' FormSDFProcessSequence closes. This differs from the screens passed to AddUC, which
             ' leave the main window usable.
             frmSeq.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -291,8 +292,9 @@ Partial Public Class FormOnePortFolioMain
         Try
             ' This is modal like the other ShowDialog entries, so the main window waits until
             ' FormFundChangeAgent closes before any further menu command runs.
-            Dim FrmRuTransfer As New FormFundChangeAgent
+            Using FrmRuTransfer As New FormFundChangeAgent
             FrmRuTransfer.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -301,8 +303,9 @@ Partial Public Class FormOnePortFolioMain
     Private Sub BtnRPIntCyberBOS_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnRPIntCyberBOS.ItemClick
         Try
             ' FormCyberBOS is shown modally, and this handler does not return until it is closed.
-            Dim FrmCyberBOS As New FormCyberBOS
+            Using FrmCyberBOS As New FormCyberBOS
             FrmCyberBOS.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -325,8 +328,9 @@ Partial Public Class FormOnePortFolioMain
         Try
             ' FormReuploadPriceFile is shown modally, and control comes back here only after it
             ' closes.
-            Dim FrmPriceUpload As New FormReuploadPriceFile
+            Using FrmPriceUpload As New FormReuploadPriceFile
             FrmPriceUpload.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
