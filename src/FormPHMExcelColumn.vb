@@ -28,8 +28,9 @@ Public Class FormPHMExcelColumn
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim frmObj As New FormPHMExcelColList
-            frmObj.ShowDialog()
+            Using frmObj As New FormPHMExcelColList
+                frmObj.ShowDialog()
+            End Using
             Call FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -42,9 +43,10 @@ Public Class FormPHMExcelColumn
     Private Sub GridUC1__EditRecord() Handles GridUC1._EditRecord
         Try
             If Me.GridUC1._GridView.FocusedRowHandle >= 0 Then
-                Dim frmObj As New FormPHMExcelColList
-                frmObj.SetExtCode(CStr(Me.GridUC1._GridView.GetFocusedRowCellValue("qCPCode")))
-                frmObj.ShowDialog()
+                Using frmObj As New FormPHMExcelColList
+                    frmObj.SetExtCode(CStr(Me.GridUC1._GridView.GetFocusedRowCellValue("qCPCode")))
+                    frmObj.ShowDialog()
+                End Using
                 Call FillGrid()
             End If
 
