@@ -173,15 +173,14 @@ Public Class FormPrice
                         MessageBox.Show(MYLanguage.Str_PriceDataChangesSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Me.Close()
                     End If
-                Else
+                End If
+            Else
                     If MessageBox.Show(MYLanguage.Str_AreYouSureToSavePriceDataChanges, MYLanguage.Str_Save, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                         Call FendarenServices.SDFRateRefService.UpdatePriceSDF(DTPrice)
                         Call SELDALIX_CallProcessFundPriceAPI()
                         MessageBox.Show(MYLanguage.Str_PriceDataChangesSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Me.Close()
                     End If
-                End If
-
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
