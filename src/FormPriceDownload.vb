@@ -272,6 +272,7 @@ Public Class FormPriceDownload
                     FendarenServices.SDFRateRefService.DownloadEqtPriceFromFendarenApi(dtpStartDate.DateTime, CStr(item.Value))
                 Next
 
+                DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                 MessageBox.Show("Price Download success. " & Environment.NewLine & "Please verify and check if there's any incorrect or missing stock price before proceed to the EOD process! ", "Download Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             End If
@@ -286,8 +287,8 @@ Public Class FormPriceDownload
         Finally
             ' Runs on every path, including when the user answers No, so the grid always reloads
             ' from the server afterwards.
-            BtnSearch_Click(Nothing, Nothing)
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            BtnSearch_Click(Nothing, Nothing)
         End Try
     End Sub
 
