@@ -132,12 +132,13 @@ Public Class FormPriceEntry
             If Me.CmbStockCode.ReadOnly = False Then
                 If dvpAdd.Validate = True Then
                     Dim DTPriceCheck As New dsSDFRateRef.aaAAAPriceSdfDataTable
-                    DTPriceCheck = FendarenServices.SDFRateRefService.GetPriceCloseByDateCodeSource(CDate(dtpPriceDate.DateTime.Date), CmbStockCode.EditValue.ToString, (cmbSource.Text))
+                    Dim sCheckCode As String = CmbStockCode.EditValue.ToString
+                    If sPdtType = "FWD" Then sCheckCode = sCheckCode & "*" & CDate(dtpMaturityDate.DateTime.Date).ToString("ddMMyyy")
+                    DTPriceCheck = FendarenServices.SDFRateRefService.GetPriceCloseByDateCodeSource(CDate(dtpPriceDate.DateTime.Date), sCheckCode, (cmbSource.Text))
 
-                    ' The check only looks at rows the service already holds. Rows still waiting
-                    ' in the grid are not compared, so the same entry can be added twice before
-                    ' saving.
-                    If DTPriceCheck.Rows.Count > 0 Then
+                    ' The check looks at rows the service already holds and at rows still waiting
+                    ' in the grid, so the same entry cannot be added twice before saving.
+                    If DTPriceCheck.Rows.Count > 0 OrElse IsPendingPrice(CDate(dtpPriceDate.DateTime.Date), sCheckCode, cmbSource.Text) Then
                         MessageBox.Show(MYLanguage.Str_PriceDataAlreadyExistInTheSystem, MYLanguage.Str_RecordExist, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
                         Dim NewRow As dsSDFRateRef.aaAAAPriceSdfRow = DTPrice.NewaaAAAPriceSdfRow
@@ -147,7 +148,7 @@ Public Class FormPriceEntry
                         If sPdtType = "FWD" Then
                             ' Forward rows store the code with a "*" and the maturity date
                             ' appended. For example, code ABC maturing 5 March 2025 becomes
-                            ' "ABC*05032025". The existence check above queries the plain code.
+                            ' "ABC*05032025". The existence check above queries this same code.
                             NewRow.qStockCode = CmbStockCode.EditValue.ToString & "*" & CDate(dtpMaturityDate.DateTime.Date).ToString("ddMMyyy")
                         Else
                             NewRow.qStockCode = CmbStockCode.EditValue.ToString
@@ -172,7 +173,7 @@ Public Class FormPriceEntry
                     Dim DTPriceCheck As New dsSDFRateRef.aaAAAPriceSdfDataTable
                     DTPriceCheck = FendarenServices.SDFRateRefService.GetPriceCloseByDateCodeSource(CDate(dtpPriceDate.DateTime.Date), txtValCode.EditValue.ToString, (cmbSource.Text))
 
-                    If DTPriceCheck.Rows.Count > 0 Then
+                    If DTPriceCheck.Rows.Count > 0 OrElse IsPendingPrice(CDate(dtpPriceDate.DateTime.Date), txtValCode.EditValue.ToString, cmbSource.Text) Then
                         MessageBox.Show(MYLanguage.Str_PriceDataAlreadyExistInTheSystem, MYLanguage.Str_RecordExist, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
                         Dim NewRow As dsSDFRateRef.aaAAAPriceSdfRow = DTPrice.NewaaAAAPriceSdfRow
@@ -208,7 +209,7 @@ Public Class FormPriceEntry
                     If GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "qStockCode") <> String.Empty Then
                         ' Every row in DTPrice was added on this form, so Delete removes it from
                         ' the table outright instead of marking it deleted.
-                        DTPrice(GridView.FocusedRowHandle).Delete()
+                        GridView.GetDataRow(GridView.FocusedRowHandle).Delete()
                     End If
                 End If
             End If
@@ -278,6 +279,13 @@ Public Class FormPriceEntry
             End If
         End Try
     End Sub
+
+    Private Function IsPendingPrice(ByVal dtDate As Date, ByVal sCode As String, ByVal sSource As String) As Boolean
+        For Each DTRow As dsSDFRateRef.aaAAAPriceSdfRow In DTPrice
+            If DTRow.PriceDate = dtDate AndAlso DTRow.qStockCode = sCode AndAlso DTRow.Source = sSource Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub SELDALIX_CallProcessFundPriceAPI()
         Try
