@@ -145,6 +145,7 @@ Public Class FormPriceUpload
                 Else
                     ' Edits the row loaded in Load, key fields included. Only add mode checks for
                     ' duplicates.
+                    If DTPriceUpload.Rows.Count = 0 Then MessageBox.Show(MYLanguage.Str_RecordNotFound, MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
                     Dim DRNewPriceUpload As FendarenServiceRef.RS_SDFSODEOD.dsSDFSODEOD.aaAAAPriceUploadSdfRow = DTPriceUpload(0)
                     DRNewPriceUpload.qFunctionName = txtFunctionName.EditValue.ToString
                     DRNewPriceUpload.Path = txtPath.EditValue.ToString
