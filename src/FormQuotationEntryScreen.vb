@@ -108,9 +108,13 @@ Public Class FormQuotationEntryScreen
     Private Sub BtnNew_Click(sender As Object, e As EventArgs) Handles BtnNew.Click
         Try
 
-            ' This runs only the designer's not-blank rules. The positive-price check lives in the
-            ' txtPrice KeyPress and Validated handlers.
+            ' This runs only the designer's not-blank rules. The positive-price check follows it.
             If Me.DvpInput.Validate() = False Then Exit Sub
+            If CDbl(txtPrice.EditValue) <= 0 Then
+                MessageBox.Show(MYLanguage.Str_PriceMustMoreThan0, MYLanguage.Str_InvalidPrice, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                txtPrice.Focus()
+                Exit Sub
+            End If
 
             Dim ds As New FendarenServiceRef.RS_SDFGeneral.dsSDFGeneral.FoAAAQuotationTrnDataTable
             ' A duplicate is the same stock, product type and counterparty. Price plays no part,
@@ -149,7 +153,7 @@ Public Class FormQuotationEntryScreen
         End Try
     End Sub
 
-    Private Sub TxtPrice_EditValueChanged(sender As Object, e As EventArgs) Handles txtPrice.EditValueChanged
+    Private Sub TxtPrice_EditValueChanged(sender As Object, e As EventArgs) Handles txtPrice.Leave
         Try
             If txtPrice.Text.Length > 0 Then
                 ' With 12 decimals, no leading zero and digit grouping, 1234.5 becomes
