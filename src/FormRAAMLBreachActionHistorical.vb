@@ -138,7 +138,7 @@ Public Class FormRAAMLBreachActionHistorical
         Try
             Try
                 ' Get the selected row's BreachSerialCode
-                Dim strBSC As String = GridView1.GetFocusedRowCellValue("BreachSerialCode").ToString
+                Dim strBSC As String = Convert.ToString(GridView1.GetFocusedRowCellValue("BreachSerialCode"))
 
                 ' Ensure a valid row is selected
                 If String.IsNullOrEmpty(strBSC) Then
@@ -171,12 +171,11 @@ Public Class FormRAAMLBreachActionHistorical
                     FendarenServices.SDFComplianceService.UpdateAMLBreachAction(breachActionDT)
 
                     MessageBox.Show($"Case {strBSC} has been reopened for rework.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                End If
 
-                ' This runs whether or not the rework was confirmed, so answering No also closes
-                ' the form.
-                LoadGrid()
-                Me.Close()
+                    ' This runs only when the rework was confirmed.
+                    LoadGrid()
+                    Me.Close()
+                End If
             Catch ex As Exception
                 If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                     Throw
