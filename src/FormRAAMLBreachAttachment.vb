@@ -78,7 +78,7 @@ Public Class FormRAAMLBreachAttachment
             Return
         End If
 
-        LblSelectedFiles.Text = $"Attachment(s): {_dt.Rows.Count}"
+        LblSelectedFiles.Text = $"Attachment(s): {_dt.Select(Nothing, Nothing, DataViewRowState.CurrentRows).Length}"
     End Sub
 
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
