@@ -72,6 +72,7 @@ Public Class FormRABRNotification
                 ' edits land in a list this form never shows.
                 Form.Set_AlertType("BR")
                 Form.ShowDialog()
+                Form.Dispose()
                 ' The list is reloaded however the dialog was closed.
                 LoadEmailList()
             End If
@@ -178,6 +179,7 @@ Public Class FormRABRNotification
             Dim Form As New FormLimitEmailAlert
             Form.Set_AlertType("BR")
             Form.ShowDialog()
+            Form.Dispose()
             ' The list is reloaded even when the dialog was cancelled.
             LoadEmailList()
         Catch ex As Exception
