@@ -29,8 +29,8 @@ Public Class FormRAClientStatus
         LabelControl4.Text = MYLanguage.Lbl_Reason
         btnSave.Text = MYLanguage.Btn_Save
         btnSave.SuperTip = GetSuperTips(MYLanguage.Stt_Save, MYLanguage.Stc_SaveCDS)
-        CMBStatus.SuperTip = GetSuperTips(MYLanguage.Stt_CMBFundCode, MYLanguage.Stc_CMBFundCode)
-        CMBFundCode.SuperTip = GetSuperTips(MYLanguage.Stt_CMBStatus, MYLanguage.Stc_CMBStatus)
+        CMBStatus.SuperTip = GetSuperTips(MYLanguage.Stt_CMBStatus, MYLanguage.Stc_CMBStatus)
+        CMBFundCode.SuperTip = GetSuperTips(MYLanguage.Stt_CMBFundCode, MYLanguage.Stc_CMBFundCode)
         CMBSource.SuperTip = GetSuperTips(MYLanguage.Stt_CMBSource, MYLanguage.Stc_CMBSource)
         GrpAML.Text = MYLanguage.Hdr_AML
         LblTitle.Text = MYLanguage.Hdr_AML
