@@ -16,7 +16,7 @@ Public Class FormRAGAgentCommAdjustment
         Me.CenterToScreen()
         ' Only these controls have their validation errors cleared when the form is reset by
         ' Initialise.
-        objValidate = {cmbAgentCode, cmbCommAssetClass, cmbCurrencyCode, txtCommAmt, cmbSubAgentCode}
+        objValidate = {cmbAgentCode, cmbCommAssetClass, cmbCurrencyCode, txtCommAmt, cmbSubAgentCode, cmbFundCode}
 
         ApplyUIText()
         Initialise()
@@ -162,8 +162,8 @@ Public Class FormRAGAgentCommAdjustment
 
         If sCompanyID <> "" Then
             sCountryCode = FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAACompanySdf", "qCompanyID", sCompanyID, "")
-            ' The rate also depends on fund and stock, but only agent and date changes call this
-            ' method. Fund and stock chosen later do not refresh the rate.
+            ' The rate also depends on fund and stock, so agent, date, fund and stock changes all
+            ' call this method.
             CalcTaxRate.EditValue = FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("COMM",
                                    dtpDate.EditValue, sCountryCode, cmbFundCode.EditValue, cmbStockCode.EditValue, "")
         End If
@@ -239,7 +239,7 @@ Public Class FormRAGAgentCommAdjustment
         End Try
     End Sub
 
-    Private Sub dtpDate_EditValueChanged(sender As Object, e As EventArgs) Handles cmbAgentCode.EditValueChanged, dtpDate.EditValueChanged
+    Private Sub dtpDate_EditValueChanged(sender As Object, e As EventArgs) Handles cmbAgentCode.EditValueChanged, dtpDate.EditValueChanged, cmbFundCode.EditValueChanged, cmbStockCode.EditValueChanged
         Try
             If dtpDate.EditValue IsNot Nothing And cmbAgentCode.EditValue IsNot Nothing Then
                 LoadTaxRate()
