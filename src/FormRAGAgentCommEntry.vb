@@ -99,6 +99,7 @@ Public Class FormRAGAgentCommEntry
             XtraMessageBox.Show(Me, "File imported successfully.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()
         Catch ex As Exception
+            ShowWaitForm(False)
             HandleException(ex)
         End Try
     End Sub
