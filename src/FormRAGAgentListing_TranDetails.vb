@@ -58,8 +58,8 @@ Public Class FormRAGAgentListing_TranDetails
     Private Sub InitializeGridControl()
         GridControlAgentTransactionDetailsTrailer = New DevExpress.XtraGrid.GridControl()
         GridControlAgentTransactionDetailsTrailer.Location = New Point(0, 50)
-        ' With the designer's 899x481 client area this is 899x381.
-        GridControlAgentTransactionDetailsTrailer.Size = New Size(Me.ClientSize.Width, Me.ClientSize.Height - 100)
+        ' Fills the client width and stops at the top of the commission grid.
+        GridControlAgentTransactionDetailsTrailer.Size = New Size(Me.ClientSize.Width, GridControlAgentCommission.Top - 50)
         GridControlAgentTransactionDetailsTrailer.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
         ' The view is tied to this control, then made its main view and registered, matching how
         ' the designer wires the commission grid.
