@@ -22,6 +22,7 @@ Public Class FormRAGAgentMasterSpecialSdf
     Dim tempFields As String
     Dim dtBizDate As Date = FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Dim bNew As Boolean = True
+    Dim bRowInEdit As Boolean = False
     Dim sAgencyCode As String = ""
     Public Sub New()
 
@@ -183,6 +184,7 @@ Public Class FormRAGAgentMasterSpecialSdf
             ' DT is replaced by a fresh table from the service, so any unsaved rows added before
             ' this point are discarded.
             DT = FendarenServices.SDFCPService.GetMasterAgentSpecialByBaseAgent(cmbBaseAgent.EditValue, cmbCommAssetClass.EditValue, cmbFundCommCat.EditValue)
+            bRowInEdit = False
             If DT.Rows.Count > 0 Then
                 ' The agency rate and calc basis are read from the first row only; all rows for
                 ' one key set are expected to share them.
@@ -217,6 +219,7 @@ Public Class FormRAGAgentMasterSpecialSdf
             row.KeyInDate = FendarenServices.UtilityService.g_dtSysNow()
             row.KeyInBy = FendarenServiceRef.SecurityManager.CurrentUser.U_ID
             DT.Add_AgentMasterSpecialSdfRow(row)
+            bRowInEdit = False
             ' SetModified and SetAdded work only on a row in the Unchanged state, so the row is
             ' accepted first and then marked for update or insert.
             row.AcceptChanges()
@@ -242,7 +245,7 @@ Public Class FormRAGAgentMasterSpecialSdf
             ' This is the index in DT, not the visual row, so it stays correct after the grid is
             ' sorted. It is -1 when no row has focus.
             Dim intIndex As Integer = gvAgentMstSpecial.GetFocusedDataSourceRowIndex
-            If intIndex >= 0 Then
+            If intIndex >= 0 AndAlso Not bRowInEdit Then
                 cmbCommAssetClass.SetMyValue(DT(intIndex).qCommAssetClass)
                 cmbFundCommCat.SetMyValue(DT(intIndex).FundCommCat)
                 cmbBaseAgent.SetMyValue(DT(intIndex).qSubAgentCode)
@@ -253,6 +256,7 @@ Public Class FormRAGAgentMasterSpecialSdf
                 ' Remove takes the row out of DT instead of marking it Deleted. Until Add is
                 ' pressed again, the row is missing from the grid and from the 100% total.
                 DT.Remove_AgentMasterSpecialSdfRow(DT(intIndex))
+                bRowInEdit = True
                 cmbFundCommCat.Enabled = False
                 cmbBaseAgent.Enabled = False
                 cmbCommAssetClass.Enabled = False
