@@ -86,9 +86,10 @@ Public Class FormRAGAgentOtherCodeSdf
                 ' branch from running.
                 Select Case UCase(sender.name)
                     Case "CMBSOURCETYPE"
-                        Dim facode As New FormRAGAgentAttributeSdf
-                        facode.SetAttriCode("SourceType")
-                        facode.ShowDialog()
+                        Using facode As New FormRAGAgentAttributeSdf
+                            facode.SetAttriCode("SourceType")
+                            facode.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
