@@ -152,6 +152,7 @@ Public Class FormRAGAgentPaymentDetails
             ' A False result makes the Shown handler close the form with Cancel.
             Return CheckIfThePaymentMatchesMainScreen(dtDataSource)
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
