@@ -3,6 +3,7 @@ Imports DevExpress.XtraEditors
 Public Class FormRAGAgentPaymentDifference
 
     Private ReadOnly _snapShotDifference As DataTable
+    Private _boldFont As Font
     Public Sub New(snapshotDifference As DataTable)
         InitializeComponent()
 
@@ -15,6 +16,9 @@ Public Class FormRAGAgentPaymentDifference
         ' MainView is a BandedGridView, which derives from GridView; any other view type makes
         ' TryCast return Nothing and AddHandler fail.
         AddHandler TryCast(gcAgentCommSumDiff.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowStyle, AddressOf GridView_RowStyle
+        AddHandler Me.Disposed, Sub(s, a)
+                                    If _boldFont IsNot Nothing Then _boldFont.Dispose()
+                                End Sub
     End Sub
 
     Private Sub GridView_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
@@ -27,7 +31,8 @@ Public Class FormRAGAgentPaymentDifference
             e.Appearance.BackColor = Color.MistyRose
             e.Appearance.ForeColor = Color.Black
             e.Appearance.BorderColor = Color.Red
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            If _boldFont Is Nothing Then _boldFont = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = _boldFont
             e.Appearance.Options.UseBackColor = True
             e.Appearance.Options.UseForeColor = True
             e.Appearance.Options.UseBorderColor = True
