@@ -124,6 +124,7 @@ Public Class FormRAGAgentPaymentReversal
         ' PaymentRef edits made in the grid.
         dtOri.DefaultView.RowFilter = "Select = True"
         dt = dtOri.DefaultView.ToTable()
+        dtOri.DefaultView.RowFilter = ""
 
         If MsgBox("Confirm REVERSE Agent Payment Transaction(s)?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Reverse Transaction") = MsgBoxResult.Yes Then
             FendarenServices.SDFCPService.RevAgentPayment(dt, dtpRevDate.EditValue)
@@ -143,6 +144,7 @@ Public Class FormRAGAgentPaymentReversal
         ' are sent.
         dtOri.DefaultView.RowFilter = "Select = True"
         dt = dtOri.DefaultView.ToTable()
+        dtOri.DefaultView.RowFilter = ""
 
         If MsgBox("Confirm UPDATE Agent Payment Transaction's Payment Reference?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Update Payment Reference") = MsgBoxResult.Yes Then
             FendarenServices.SDFCPService.UpdateAgentPmtReference(dt)
