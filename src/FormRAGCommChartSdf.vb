@@ -76,6 +76,7 @@ Public Class FormRAGCommChartSdf
         CalcOvrRate.Text = 0
         cmbAgentComCat.Enabled = True
         dtpEffectiveDate.Enabled = True
+        cmbCommAssetClass.Enabled = True
         gcCommChart.DataSource = Nothing
         RemoveControlError()
     End Sub
@@ -300,20 +301,20 @@ Public Class FormRAGCommChartSdf
 #Region "Grid Double Click"
     Private Sub gvCommChart_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gvCommChart.DoubleClick
         Try
-            ' The data source index is used rather than the row handle, since sorting the grid
-            ' changes the visible order but not the row's position in DTCC.
-            Dim lIndex As Integer = gvCommChart.GetFocusedDataSourceRowIndex()
+            ' The underlying data row is read through the focused row handle, so neither sorting
+            ' the grid nor deleted rows change which entry of DTCC is taken.
+            Dim drFocused As RS_SDFCP.DsProAgyBo._AgentCommChartSdfRow = TryCast(gvCommChart.GetDataRow(gvCommChart.FocusedRowHandle), RS_SDFCP.DsProAgyBo._AgentCommChartSdfRow)
 
-            If lIndex >= 0 Then
+            If drFocused IsNot Nothing Then
 
-                cmbRank.SetMyValue(DTCC(lIndex).Rank)
-                cmbCommAssetClass.SetMyValue(DTCC(lIndex).qCommAssetClass)
-                CalcOvrRate.EditValue = DTCC(lIndex).OvrRate
-                cmbCalcBasis.SetMyValue(DTCC(lIndex).CalcBasis)
+                cmbRank.SetMyValue(drFocused.Rank)
+                cmbCommAssetClass.SetMyValue(drFocused.qCommAssetClass)
+                CalcOvrRate.EditValue = drFocused.OvrRate
+                cmbCalcBasis.SetMyValue(drFocused.CalcBasis)
 
                 ' An entry is edited by moving it back into the editors. It returns to DTCC only
                 ' when Add is pressed again.
-                DTCC.Remove_AgentCommChartSdfRow(DTCC(lIndex))
+                DTCC.Remove_AgentCommChartSdfRow(drFocused)
 
                 cmbAgentComCat.Enabled = False
                 dtpEffectiveDate.Enabled = False
@@ -372,10 +373,12 @@ Public Class FormRAGCommChartSdf
                             drTemp.KeyInBy = SecurityManager.CurrentUser.U_ID
                             drTemp.KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                         Next
-                    End If
 
-                    FendarenServices.SDFCPService.UpdateAgentCommChart(dtRank)
-                    MessageBox.Show(MYLanguage.Str_RecordsSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        FendarenServices.SDFCPService.UpdateAgentCommChart(dtRank)
+                        MessageBox.Show(MYLanguage.Str_RecordsSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Else
+                        Exit Sub
+                    End If
                 End If
                 Me.Close()
             End If
