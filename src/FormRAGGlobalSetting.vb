@@ -71,9 +71,12 @@ Public Class FormRAGGlobalSetting
             iCurCloseSeq = FendarenServices.UtilityService.GetDesc("S_Value", "_Setting", "S_Name", "AgencyCurrCloseSeq", "")
             dtCloseDate.EditValue = FendarenServices.UtilityService.GetAgencyCurrCloseDate()
             CmbCloseCurrSequence.SetMyValue(iCurCloseSeq)
-            ' A blank or non-numeric setting makes CDbl throw, so the calc method below is not
-            ' loaded.
-            CalcWTHTaxRate.EditValue = CDbl(FendarenServices.UtilityService.GetDesc("S_Value", "_Setting", "S_Name", "AgencyWithholdingTax", ""))
+            ' A blank or non-numeric setting leaves the rate empty, and the calc method below is
+            ' still loaded.
+            Dim dWTHTax As Double
+            If Double.TryParse(Convert.ToString(FendarenServices.UtilityService.GetDesc("S_Value", "_Setting", "S_Name", "AgencyWithholdingTax", "")), dWTHTax) Then
+                CalcWTHTaxRate.EditValue = dWTHTax
+            End If
             ' The stored setting is used as the combo index, so item order must match the stored
             ' codes: 0 is Gross Amount * Rate, 1 is Gross Amount * (1-1/(1+Rate)).
             cmbSalesChrgCalcMethod.SelectedIndex = FendarenServices.UtilityService.GetDesc("S_Value", "_Setting", "S_Name", "AgencyCapTrnSalesChrgCalcMethod", "")
