@@ -351,9 +351,9 @@ Public Class FormRAGLodCovenantDetails
                     .LastKeyInDate = UtilityService.g_dtSysNow()
                 End With
 
-                ' The row is added only when the lookup returned no rows. A fetched row already
+                ' The row is added only when a new row was prepared. A fetched row already
                 ' belongs to DT_Covenant.
-                If DT_CovenantDummy.Count <= 0 Then
+                If bNewRow Then
                     DT_Covenant.Rows.Add(DR_Covenant)
                 End If
 
@@ -501,7 +501,7 @@ Public Class FormRAGLodCovenantDetails
                 ' The row is kept so btnAddRecipient_Click updates it in place. The filter below
                 ' hides it, so the footer balance shows what is left for it. Example: with rows
                 ' 0.6 and 0.4, editing the 0.4 row shows "Balance : 0.400000".
-                DR_CovBreakdown = DT_CovBreakdown.Rows(GridViewRecipient.GetFocusedDataSourceRowIndex)
+                DR_CovBreakdown = CType(GridViewRecipient.GetDataRow(GridViewRecipient.FocusedRowHandle), RS_Lodgement.DsProAgyBo.Lod_CovenantBreakdownRow)
 
                 'Filter Breakdown Level of edited Row
                 DT_CovBreakdown.DefaultView.RowFilter = "Level <> " & covLvl.ToString
@@ -534,7 +534,7 @@ Public Class FormRAGLodCovenantDetails
                 txtRecipientCommission.Text = commission
                 dtpReceipientEffectiveDate.EditValue = effDate
 
-                DR_CovBreakdown = DT_CovBreakdown.Rows(GridViewRecipient.GetFocusedDataSourceRowIndex)
+                DR_CovBreakdown = CType(GridViewRecipient.GetDataRow(GridViewRecipient.FocusedRowHandle), RS_Lodgement.DsProAgyBo.Lod_CovenantBreakdownRow)
 
                 'Filter Breakdown Level of edited Row
                 DT_CovBreakdown.DefaultView.RowFilter = "Level <> " & covLvl.ToString
