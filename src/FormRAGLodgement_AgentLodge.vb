@@ -250,6 +250,8 @@ Public Class FormRAGLodgement_AgentLodge
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
