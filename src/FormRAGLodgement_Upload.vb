@@ -226,8 +226,12 @@ Public Class FormRAGLodgement_Upload
     Private Sub btnSingleEntry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSingleEntry.Click
 
         ' validate required values
-        If String.IsNullOrEmpty(CmbStockCode.EditValue) OrElse String.IsNullOrEmpty(txtAccPolicyNo.Text) OrElse String.IsNullOrEmpty(txtCommissionAmt.Text) OrElse CDbl(txtCommissionAmt.Text) = 0 Then
+        If String.IsNullOrEmpty(CmbStockCode.EditValue) OrElse String.IsNullOrEmpty(txtAccPolicyNo.Text) OrElse String.IsNullOrEmpty(txtCommissionAmt.Text) OrElse Not IsNumeric(txtCommissionAmt.Text) OrElse CDbl(txtCommissionAmt.Text) = 0 Then
             XtraMessageBox.Show("Please make sure ProductCode / Account/PolicyNo And Commision amount Is Not empty")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtContributionAmt.Text) Then
+            XtraMessageBox.Show("Please make sure Contribution amount Is a number")
             Exit Sub
         End If
         Dim newrow As DataRow
@@ -370,7 +374,6 @@ Public Class FormRAGLodgement_Upload
                         Exit Sub
                     End If
 
-                    lodgeData.Rows.Clear()
                     ' Every file is read as Xlsx whatever its extension. The same workbook object
                     ' is reused, and each load replaces the previous contents.
                     workbook.LoadDocument(ExcelFilePath, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
@@ -419,7 +422,7 @@ Public Class FormRAGLodgement_Upload
                     rowEnd = V
                     If rowEnd = rowStart Then
                         XtraMessageBox.Show(MYLanguage.Str_NoDataFound)
-                        Exit Sub
+                        Continue For
                     End If
 
                     For i As Integer = rowStart To rowEnd - 1
@@ -452,16 +455,17 @@ Public Class FormRAGLodgement_Upload
                         ' Columns are placed by position into combinedDt: F is the policy number,
                         ' H the client name, G the SubProductID and B the RecordType.
                         combinedDt.Rows.Add(mappedValue, workbook.Worksheets.ActiveWorksheet.Columns("F")(i).DisplayText.Trim().ToString, _
-                                         AmountContribution, _
+                                         CommissionAmount, _
                                          workbook.Worksheets.ActiveWorksheet.Columns("H")(i).DisplayText.Trim().ToString, _
                                          Date1, IO.Path.GetFileName(filePath), workbook.Worksheets.ActiveWorksheet.Columns("G")(i).DisplayText.Trim().ToString, _
                                          workbook.Worksheets.ActiveWorksheet.Columns("B")(i).DisplayText.Trim().ToString, _
-                                         CommissionAmount)
+                                         AmountContribution)
                     Next
 
                     ' combinedDt gathers rows across all files, while lodgeData is emptied for
                     ' each file and then refilled from combinedDt. After the loop, lodgeData
                     ' therefore holds the rows of every file read so far, each once.
+                    lodgeData.Rows.Clear()
                     For i As Integer = 0 To combinedDt.Rows.Count - 1
                         Dim newRow As DataRow
                         newRow = lodgeData.NewRow()
