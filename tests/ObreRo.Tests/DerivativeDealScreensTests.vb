@@ -353,4 +353,23 @@ Public Class DerivativeDealScreensTests
         Dim posted = AppServer.Store.Table("BoAAAPositionTrn").Select("qStockCode = 'DDSCE02' AND qRefStockCode = 'DDSCE01'")
         Assert.Equal({"DDSF1:2500:-10000", "DDSF2:1000:-3600"}, posted.Select(Function(r) CStr(r("qFundCode")) & ":" & CDbl(r("UnitFaceValue")) & ":" & CDbl(r("Proceed"))).OrderBy(Function(x) x).ToArray())
     End Sub
+
+    ' PORTFOLIO > Trade Matching > CTM Matched Trade Report, Export: a name ending in ".PDF" (typed in
+    ' upper case) is saved as a PDF, not as Excel data under a PDF name.
+    <Fact>
+    Public Sub MatchedTradeReportExportedUnderAnUpperCasePdfNameIsAPdf()
+        SignIn()
+        Dim target As String = IO.Path.Combine(IO.Path.GetTempPath(), "G2Matched" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".PDF")
+        Try
+            Dim f As New FormCTMMatchedTradeRpt
+            f.SetTradeDateCycle(Date.Today, 0)
+            OpenDialog(f, Sub()
+                              ChooseFile(target)
+                              Press(f, "BtnExport")
+                          End Sub)
+            Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(target).Take(4).ToArray()))
+        Finally
+            IO.File.Delete(target)
+        End Try
+    End Sub
 End Class

@@ -1,3 +1,6 @@
+Imports System.Reflection
+Imports DevExpress.XtraEditors
+
 ' The fund fee screens opened by the ribbon, created as their handlers create them, against the
 ' application server stand-in.
 Public Class FundFeeScreensTests
@@ -119,6 +122,29 @@ Public Class FundFeeScreensTests
         Assert.Equal("dbo.Min(@NAV*0.01,500)", CStr(saved("Formula")))
         Assert.Equal("@NAV", CStr(saved("FormulaField")))
         Assert.Equal("F", CStr(saved("FeeCalcMethod")))
+    End Sub
+
+    ' PORTFOLIO > Fund Fee Setting: a fee of the fund's list deleted with the Delete key leaves the list,
+    ' and the fee type's list still loads.
+    <Fact>
+    Public Sub FundFeeSettingListsTheFeeTypesAfterAFeeIsDeleted()
+        SignIn()
+        Dim frmFundAccFee As New ObreRo.FormFundAccrualFee("", False)
+        Dim left As Integer = -1, offered As DataTable = Nothing
+        OpenDialog(frmFundAccFee, Sub()
+                                      Find(Of FendarenControls.FendarenLookUpEdit)(frmFundAccFee, "cmbFundCode").SetMyValue("FUND02")
+                                      Dim view = ViewOf(frmFundAccFee, "gcFee")
+                                      view.FocusedRowHandle = 0
+                                      Dim table As DataGridView = view.GridControl.Controls.OfType(Of DataGridView)().First()
+                                      GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(table, {New KeyEventArgs(Keys.Delete)})
+                                      left = ListedIn(view.GridControl, "qFeeType").Count
+                                      PickFromList(frmFundAccFee, "cmbFeeType", Nothing)
+                                      offered = TryCast(Find(Of LookUpEdit)(frmFundAccFee, "cmbFeeType").Properties.DataSource, DataTable)
+                                  End Sub)
+        Assert.Equal(AppServer.Store.Table("BoAAAFeeAccrualSdf").Select("qFundCode = 'FUND02'").Length - 1, left)
+        Assert.Empty(Messages)
+        Assert.NotNull(offered)
+        Assert.NotEmpty(offered.Rows)
     End Sub
 
 End Class

@@ -59,6 +59,8 @@ Public Class Jobs52BTests
         Assert.Contains("UTF001 UP", listed)
         Assert.Contains("UTF001 US", listed)
         Assert.Contains("Sent!", Messages)
+        ' the send that succeeded is not followed by a "no data" error
+        Assert.DoesNotContain("No data to send.", Messages)
         Dim mail As String = IO.File.ReadAllText(Assert.Single(IO.Directory.GetFiles(outbox, "*.eml").Except(before)))
         Assert.Contains("To: dealing@fundhouse.example", mail)
         Assert.Contains("UTFORD52B02 | FUND03 | FHL01 | UTF001 | UP | 0 | 20,000", mail)

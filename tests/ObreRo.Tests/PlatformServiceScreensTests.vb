@@ -213,6 +213,26 @@ Public Class PlatformServiceScreensTests
         Assert.Equal("director", CStr(stored("RpType")))
     End Sub
 
+    ' Edit Director for a name no longer stored (FormFundPrincipal's Edit opens the form as here): the
+    ' form says the record is not found and closes itself, and nothing is stored.
+    <Fact>
+    Public Sub RelatedPartyEditOfANameNotStoredSaysSoAndCloses()
+        SignIn()
+        Dim fullName As String = Unique("Gone ")
+        Dim saidOnOpening As String() = Nothing
+        Dim host As New Form
+        OpenDialog(host, Sub()
+                             Dim frmEdit As New FormAmlaRelatedParties("P0001", "director", fullName, False)
+                             saidOnOpening = Messages.ToArray()
+                             ' the caller goes on to show it (a form closed before it has a window is disposed)
+                             Assert.False(frmEdit.IsDisposed)
+                             RunModal(frmEdit, Sub()
+                                               End Sub)
+                         End Sub)
+        Assert.Equal({"Record not found."}, saidOnOpening)
+        Assert.Empty(StoreRows("aaAAAAmlaRelatedParties", "Fullname", fullName))
+    End Sub
+
     ' The collate screen's mail group (FormCollateParam.ComboAdd opens FormRRMailList): a group needs its
     ' name and description; the group saved with its addresses (RadarReportService) opens again for
     ' editing with them, and saved under a new name it replaces the old one.
@@ -320,6 +340,31 @@ Public Class PlatformServiceScreensTests
         Assert.Equal("Pending Response(New)", statusFlag)
         Assert.Equal(1000000D, CDec(sampleFace))
         Assert.Equal("RN", flagged)
+    End Sub
+
+    ' PORTFOLIO > CTM Fund Mapping, the list opened without a source type (as the BlackRock Aladdin screen
+    ' opens it): New, with the external code and source type of a stored mapping typed in, changes that
+    ' mapping's local fund instead of storing a second mapping of the same code.
+    <Fact>
+    Public Sub FundMappingTypedInAgainChangesTheStoredOne()
+        SignIn()
+        AppServer.Store.Insert("FoCTMMapFundPdf", "qExtCode", "EXTG2MAP", "qLocalCode", "FUND01", "SourceType", "EFM", "KeyInBy", "admin")
+        Try
+            Dim list As New FormCTMMapFundList
+            OpenDialog(list, Sub()
+                                 WhenShown(Of FormCTMMapFundSDF)(Sub(f)
+                                                                     Find(Of TextEdit)(f, "TxtExtCode").Text = "EXTG2MAP"
+                                                                     Find(Of TextEdit)(f, "TxtSourceType").Text = "EFM"
+                                                                     PickFromList(f, "CmbFundCode", "FUND02")
+                                                                     Press(f, "BtnSave")
+                                                                 End Sub)
+                                 list.GridUC1._ToolBar.Items("BtnNew1").PerformClick()
+                             End Sub)
+            Dim stored As DataRow() = AppServer.Store.Table("FoCTMMapFundPdf").Select("qExtCode = 'EXTG2MAP'")
+            Assert.Equal({"FUND02"}, stored.Select(Function(r) Convert.ToString(r("qLocalCode"))).ToArray())
+        Finally
+            AppServer.Store.Delete("FoCTMMapFundPdf", "qExtCode", "EXTG2MAP")
+        End Try
     End Sub
 
 End Class

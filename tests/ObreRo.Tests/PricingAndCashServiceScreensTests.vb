@@ -571,4 +571,29 @@ Public Class PricingAndCashServiceScreensTests
         Assert.True(CBool(AppServer.Store.ToType(AppServer.Store.Table("FoAAAApprovalTrn").Select("qApprovalID = 'APR90000001'").Single()("ReversalFlag"), GetType(Boolean))))
     End Sub
 
+    ' Transaction Approval > Delegate > Edit: the user's own delegation opens with its stored amount, and
+    ' saving it unchanged keeps that amount.
+    <Fact>
+    Public Sub DelegationOpenedForEditingShowsAndSavesItsAmount()
+        SignIn()
+        Dim stored As DataRow = AppServer.Store.Table("_Limit_DelegationHst").Select("qDELID = 'DEL00000001'").Single()
+        Dim kept As Object() = stored.ItemArray
+        Dim shown As String = Nothing
+        Try
+            Dim d As New FormLimitDelegateLimit
+            d.Set_Parameters("APPROVAL", "DEL00000001")
+            OpenDialog(d, Sub()
+                              shown = d.TxtLimit.Text
+                              Answers.Enqueue(DialogResult.Yes)
+                              d.BtnSave.PerformClick()
+                          End Sub)
+            Assert.Equal(200000.0, CDbl(shown))
+            Assert.Equal({MainMdl.MYLanguage.Str_ConfirmSave, MainMdl.MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
+            Assert.Equal(200000.0, CDbl(AppServer.Store.Table("_Limit_DelegationHst").Select("qDELID = 'DEL00000001'").Single()("DelegationAmt")))
+        Finally
+            AppServer.Store.Table("_Limit_DelegationHst").Select("qDELID = 'DEL00000001'").Single().ItemArray = kept
+            AppServer.Store.Table("_Limit_DelegationHst").AcceptChanges()
+        End Try
+    End Sub
+
 End Class

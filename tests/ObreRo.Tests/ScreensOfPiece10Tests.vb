@@ -102,6 +102,38 @@ Public Class ScreensOfPiece10Tests
         Assert.Contains(Class_EN_US.Str_SuccessfullySaved, Messages)
     End Sub
 
+    ' Cycle Sequence with a two-digit cycle: Cycle 12 (stored as cycle 11) shows its own sequence and
+    ' saves into its own row, not into Cycle 2's.
+    <Fact>
+    Public Sub CycleSequenceShowsAndSavesATwoDigitCycle()
+        SignIn()
+        AppServer.Store.Insert("_aaAAACycleSdf", "qCycle", 11, "Description", "Cycle 12", "BoBizDate", New Date(2026, 10, 15), "BoLstBizDate", New Date(2026, 10, 14), "BoLstLstBizDate", New Date(2026, 10, 13), "OptSeq", "Sequence 1", "CurSeq", 2, "EODLock", False)
+        Try
+            Dim frm As New FormCycleSequence
+            Dim shownDate As Date, sequence As String = Nothing
+            OpenDialog(frm, Sub()
+                                Dim cycle As LookUpEdit = Find(Of LookUpEdit)(frm, "CmbCycle")
+                                cycle.Focus()
+                                PressEllipsis(cycle)
+                                cycle.EditValue = "Cycle 12"
+                                cycle.ClosePopup()
+                                Find(Of ComboBoxEdit)(frm, "cboSequence").Focus()
+                                Application.DoEvents()
+                                shownDate = Find(Of DateEdit)(frm, "dtpBizDate").DateTime
+                                sequence = Find(Of ComboBoxEdit)(frm, "cboSequence").Text
+                                Find(Of ComboBoxEdit)(frm, "cboEODLock").EditValue = "True"
+                                AnswerYes(2)
+                                Press(frm, "btnSave")
+                            End Sub)
+            Assert.Equal(New Date(2026, 10, 15), shownDate)
+            Assert.Equal("Sequence 1", sequence)
+            Assert.True(CBool(StoreRow("_aaAAACycleSdf", "qCycle", "11")("EODLock")))
+            Assert.Equal("Cycle 2", CStr(StoreRow("_aaAAACycleSdf", "qCycle", "1")("Description")))
+        Finally
+            AppServer.Store.Delete("_aaAAACycleSdf", "qCycle", 11)
+        End Try
+    End Sub
+
     ' The GL code screen (nothing in the program opens it; held here as a tab would hold it): New opens
     ' the fields, an account type that exists and a product code with a letter are refused, the codes
     ' are built from the map library and the product code, Save adds them to the chart of accounts,

@@ -294,6 +294,57 @@ Public Class ScreensOfPiece3Tests
         End Try
     End Sub
 
+    ' A company whose stored logo is missing opens in Edit with its other address lines and e-invoice
+    ' codes; saved with a new logo, it keeps them.
+    <Fact>
+    Public Sub CompanyWizardKeepsTheAddressLinesOfACompanyWithoutALogo()
+        SignIn()
+        Dim companyID As String = "L" & (DateTime.Now.Ticks Mod 100000000).ToString()
+        Dim companies As DataTable = AppServer.Store.Table("aaAAACompanySdf")
+        Dim company As DataRow = companies.NewRow()
+        company.ItemArray = StoreRows("aaAAACompanySdf").Single(Function(r) Convert.ToString(r("qCompanyID")) = "FDR").ItemArray
+        company("qCompanyID") = companyID
+        company("CompanyCode") = companyID
+        company("Address1") = "Jalan Tun Razak"
+        company("Address2") = "Wisma Logo"
+        company("CompanyLogo") = DBNull.Value
+        companies.Rows.Add(company)
+        companies.AcceptChanges()
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), companyID)).FullName
+        Dim logo As String = IO.Path.Combine(folder, companyID & ".png")
+        Using bmp As New System.Drawing.Bitmap(4, 4)
+            bmp.Save(logo, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim oUC As New UCCompanyList
+        Dim shown As String = Nothing
+        Try
+            OpenTab(oUC, "Company", Sub()
+                                        Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                        grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qCompanyID").IndexOf(companyID)
+                                        WhenShown(Of FormCompanyWizard)(Sub(f)
+                                                                            Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "WizardControl")
+                                                                            WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                            shown = Find(Of TextEdit)(f, "txtAddress2").Text
+                                                                            Dim logoEdit As ButtonEdit = Find(Of ButtonEdit)(f, "btnCompanyLogo")
+                                                                            ChooseFile(logo)
+                                                                            logoEdit.PerformClick(logoEdit.Properties.Buttons(0))
+                                                                            WizardButton(wizard, wizard.NextText).PerformClick()
+                                                                            WizardButton(wizard, wizard.FinishText).PerformClick()
+                                                                        End Sub)
+                                        grid._ToolBar.Items("ToolStripButton3").PerformClick()
+                                    End Sub)
+            Assert.Equal("Jalan Tun Razak", shown)
+            Assert.Contains(MYLanguage.Str_SuccessfullySaved, Messages)
+            Dim saved As DataRow = StoreRows("aaAAACompanySdf").Single(Function(r) Convert.ToString(r("qCompanyID")) = companyID)
+            Assert.Equal("Jalan Tun Razak", Convert.ToString(saved("Address1")))
+            Assert.Equal("Wisma Logo", Convert.ToString(saved("Address2")))
+            Assert.Equal("MYS", Convert.ToString(saved("CountryCode")))
+        Finally
+            IO.Directory.Delete(folder, True)
+            AppServer.Store.Delete("aaAAACompanySdf", "qCompanyID", companyID)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub BondImpairmentListsTheFundsHoldingAndImpairsItAtAPrice()
         SignIn()
@@ -495,6 +546,40 @@ Public Class ScreensOfPiece3Tests
         Assert.Equal("KAPPMYKL", Convert.ToString(copy("SwiftCode")))
         Assert.Equal("Tan Ah Kow", Convert.ToString(copy("CPContactPerson")))
         Assert.Equal("admin", Convert.ToString(copy("KeyInBy")))
+    End Sub
+
+    ' A fund house duplicated under a new code keeps its fund-house record with the upfront tax
+    ' calculation method chosen for it.
+    <Fact>
+    Public Sub CounterPartyWizardDuplicatesAFundHouseWithItsUpfrontTaxMethod()
+        SignIn()
+        Dim stamp As String = (DateTime.Now.Ticks Mod 1000000).ToString()
+        Dim source As String = "FHS" & stamp, newCode As String = "FHD" & stamp
+        Dim parties As DataTable = AppServer.Store.Table("aaAAACounterPartySdf")
+        Dim fundHouse As DataRow = parties.NewRow()
+        fundHouse.ItemArray = StoreRows("aaAAACounterPartySdf").Single(Function(r) Convert.ToString(r("qCPCode")) = "BRK07").ItemArray
+        fundHouse("qCPCode") = source
+        fundHouse("CPName") = "Kappa Asset Management"
+        fundHouse("qCPType") = 6
+        parties.Rows.Add(fundHouse)
+        parties.AcceptChanges()
+        AppServer.Store.Insert("aaUTFFundHouseSdf", "qCPCode", source, "PaymentType", "CHQ", "CommRatio", 1.5D, "CommCalcBasis", "NAV", "UpfrontTaxCalcMethod", 2, "KeyInBy", "admin", "KeyInDate", New Date(2026, 1, 2))
+        Dim f As New FormCounterParty()
+        OpenDialog(f, Sub()
+                          Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(f, "Wizard")
+                          Find(Of RadioGroup)(f, "RadioGrpMode").SelectedIndex = 2
+                          Find(Of RadioGroup)(f, "RadioGrpStep1").SelectedIndex = 6
+                          Pick(f, "CmbCPCode", source)
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          Find(Of TextEdit)(f, "TxtDupNewCode").Text = newCode
+                          Find(Of TextEdit)(f, "TxtDupNewName").Text = "Kappa Asset Management (Labuan)"
+                          WizardButton(wizard, wizard.NextText).PerformClick()
+                          WizardButton(wizard, wizard.FinishText).PerformClick()
+                      End Sub)
+        Assert.Contains(MYLanguage.Str_CPChangesSaveSuccessfully, Messages)
+        Dim copy As DataRow = StoreRows("aaUTFFundHouseSdf").Single(Function(r) Convert.ToString(r("qCPCode")) = newCode)
+        Assert.Equal("NAV", Convert.ToString(copy("CommCalcBasis")))
+        Assert.Equal("2", Convert.ToString(copy("UpfrontTaxCalcMethod")))
     End Sub
 
     ' ---- Transactions ----
@@ -783,4 +868,48 @@ Public Class ScreensOfPiece3Tests
     Private Shared Function StoreRows(ByVal table As String) As DataRow()
         Return AppServer.Store.Table(table).Select()
     End Function
+
+    ' Portfolio Fund SDF, Edit of FUND01: the fund wizard ticks the fund's charges, and not a charge type
+    ' whose code only begins with one of them.
+    <Fact>
+    Public Sub FundWizardTicksOnlyTheChargesOfTheFund()
+        SignIn()
+        AppServer.Store.Insert("BoAAAChargesCode", "qChargesType", "BRKFEE2", "Description", "Brokerage fee, second rate")
+        Dim ticked As String() = Nothing
+        Dim oUC As New UCFundList
+        Try
+            OpenTab(oUC, "Portfolio Fund SDF", Sub()
+                                                   Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                                   grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("FUND01")
+                                                   WhenShown(Of FormFundWizard)(Sub(f)
+                                                                                    Dim charges = Find(Of CheckedListBoxControl)(f, "CmbCharges")
+                                                                                    ticked = charges.Items.Cast(Of DevExpress.XtraEditors.Controls.CheckedListBoxItem)().Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) CStr(i.Value)).ToArray()
+                                                                                End Sub)
+                                                   grid._ToolBar.Items("ToolStripButton3").PerformClick()
+                                               End Sub)
+            Assert.Contains("BRKFEE", ticked)
+            Assert.DoesNotContain("BRKFEE2", ticked)
+        Finally
+            AppServer.Store.Delete("BoAAAChargesCode", "qChargesType", "BRKFEE2")
+        End Try
+    End Sub
+
+    ' Global Setting: a date setting stored in a form the screen cannot read shows the error and no date;
+    ' saving the other settings leaves that stored date as it was.
+    <Fact>
+    Public Sub GlobalSettingSaveKeepsADateItCouldNotRead()
+        SignIn()
+        AppServer.Store.Insert("_Setting", "S_Name", "G6YearEndDate", "S_Value", "2025-12-31", "S_Type", "GLOBAL", "S_SC_ID", 22, "S_ST_ID", 4, "S_Title", "Year end", "S_CaptionLine", "", "S_PutLineAfter", 0)
+        Try
+            Dim f As New FormGlobalSetting()
+            OpenDialog(f, Sub()
+                              Answers.Enqueue(DialogResult.Yes)
+                              Press(f, "BtnOK")
+                          End Sub)
+            Assert.Equal({MainMdl.MYLanguage.Str_ErrorLoadDateFormat, MainMdl.MYLanguage.Str_AreYouSureSave, MainMdl.MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
+            Assert.Equal("2025-12-31", Convert.ToString(AppServer.Store.Table("_Setting").Select().Single(Function(r) Convert.ToString(r("S_Name")) = "G6YearEndDate")("S_Value")))
+        Finally
+            AppServer.Store.Delete("_Setting", "S_Name", "G6YearEndDate")
+        End Try
+    End Sub
 End Class

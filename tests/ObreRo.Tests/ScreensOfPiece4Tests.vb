@@ -249,6 +249,60 @@ Public Class ScreensOfPiece4Tests
     End Sub
 
     <Fact>
+    Public Sub PriceHistoryOfATypedCodeIsSavedWithOverride()
+        SignIn()
+        Dim newPrice As Decimal = 1.2D + (Environment.TickCount Mod 1000) / 10000D
+        Dim form As New FormPrice
+        OpenDialog(form, Sub()
+                             Find(Of DateEdit)(form, "dtpStartDate").DateTime = New Date(2026, 2, 2)
+                             Find(Of DateEdit)(form, "dtpEndDate").DateTime = New Date(2026, 2, 2)
+                             ' With Override the code typed is searched, and the changed price saved, as it is.
+                             Find(Of CheckEdit)(form, "BtnOverride").Checked = True
+                             Find(Of TextEdit)(form, "txtValCode").EditValue = "1155"
+                             Press(form, "BtnSearch")
+                             Dim grid As GridView = View(form, "gcPrice")
+                             Assert.Equal(1, grid.RowCount)
+                             grid.SetRowCellValue(0, "Price", newPrice)
+                             PressAnsweringYes(form, "BtnSave")
+                             Assert.Contains(Class_EN_US.Str_PriceDataChangesSaved, Messages)
+                         End Sub)
+        Dim saved As DataRow = AppServer.Store.Table("aaAAAPriceSdf").Select("qStockCode = '1155'").Single(Function(r) CDate(r("PriceDate")) = New Date(2026, 2, 2))
+        Assert.Equal(newPrice, CDec(saved("Price")))
+    End Sub
+
+    <Fact>
+    Public Sub PriceEntryDeletesTheRowPickedInTheSortedGridAndSavesTheOther()
+        SignIn()
+        Dim day As New Date(2025, 11, 14)
+        Dim form As New FormPriceEntry
+        Try
+            OpenDialog(form, Sub()
+                                 For Each entry In {Tuple.Create("1155", 1.35D), Tuple.Create("4707", 99D)}
+                                     Find(Of DateEdit)(form, "dtpPriceDate").DateTime = day
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(form, "CmbStockCode").SetMyValue(entry.Item1)
+                                     Find(Of ComboBoxEdit)(form, "cmbSource").SelectedIndex = 0
+                                     Find(Of CalcEdit)(form, "calPrice").EditValue = entry.Item2
+                                     Find(Of CalcEdit)(form, "calYTM").EditValue = 0D
+                                     Press(form, "btnAdd")
+                                 Next
+                                 Dim grid As GridView = View(form, "gcPrice")
+                                 Assert.Equal({"1155", "4707"}, ShownIn(grid, "qStockCode").ToArray())
+                                 ' Sorted by stock code, last first, 4707 is the top row: its delete button removes it.
+                                 grid.Columns("qStockCode").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                 AnsweringYes(Sub() ClickCell(grid, 0, grid.Columns.Cast(Of Columns.GridColumn)().First(Function(c) c.Name = "gvColDelete"), 5))
+                                 Assert.Equal({"1155"}, ShownIn(grid, "qStockCode").ToArray())
+                                 PressAnsweringYes(form, "btnSave")
+                                 Assert.Contains(Class_EN_US.Str_NewPriceDataAdded, Messages)
+                             End Sub)
+            Dim ofDay = Function(stock As String) AppServer.Store.Table("aaAAAPriceSdf").Select("qStockCode = '" & stock & "'").Where(Function(r) CDate(r("PriceDate")) = day).ToArray()
+            Assert.Equal(1.35D, CDec(ofDay("1155").Single()("Price")))
+            Assert.Empty(ofDay("4707"))
+        Finally
+            AppServer.Store.Delete("aaAAAPriceSdf", "PriceDate", day)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CurrencyPairIsAddedListedAndDeleted()
         SignIn()
         Dim screen As New UCCurrencyPairList

@@ -557,6 +557,30 @@ Public Class ScreensOfPiece5Tests
         Assert.Equal("BND", CStr(saved(0)("qProductType")))
     End Sub
 
+    ' BOND > Quotation Entry Screen: a quotation priced at zero is refused on New, the entry stays open
+    ' and nothing is stored.
+    <Fact>
+    Public Sub QuotationEntryRefusesAQuotationPricedAtZero()
+        SignIn()
+        Dim UC As New UcRPQuotationEntryScreen
+        UC.Set_ProductType("BND")
+        Dim keptOpen As Boolean = False
+        OpenTab(UC, "Quotation Entry Screen",
+                Sub()
+                    WhenShown(Of FormQuotationEntryScreen)(Sub(f)
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbStockCode").SetMyValue("5347")
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbCPCode").SetMyValue("CUST02")
+                                                               Find(Of DevExpress.XtraEditors.TextEdit)(f, "txtPrice").EditValue = "0"
+                                                               Press(f, "BtnNew")
+                                                               keptOpen = f.Visible
+                                                           End Sub)
+                    Press(UC, "BtnNew")
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_PriceMustMoreThan0, Messages)
+                End Sub)
+        Assert.True(keptOpen)
+        Assert.Empty(StoreRows("FoAAAQuotationTrn", "qCPCode", "CUST02").Where(Function(r) CStr(r("qStockCode")) = "5347"))
+    End Sub
+
     ' REPORT > Parameter Setting: choosing a user-defined report lists its parameters; a caption changed
     ' and saved (confirmed) is kept on the report's template; with no report chosen Save asks nothing.
     <Fact>

@@ -132,6 +132,33 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(3, Messages.Count)
     End Sub
 
+    ' Portfolio > Benchmark Rate: a stored rate listed by a search whose start date carries a time of day
+    ' is kept when the list is saved again, not taken for a rate outside the range and deleted.
+    <Fact>
+    Public Sub BenchmarkRateListedFromATimedStartIsKeptBySave()
+        SignIn()
+        Dim day As Date = FreeDay("aaAAARateBenchmarkSdf", "qBenchmarkCode = 'QBENCH01'", "qDate", New Date(2032, 1, 1))
+        Dim frm As New FormBenchmarkRate
+        OpenDialog(frm, Sub()
+                            frm.CmbBenchmarkCode.EditValue = "QBENCH01"
+                            frm.dtpStartDate.DateTime = day
+                            frm.dtpEndDate.DateTime = day
+                            frm.BtnSearch.PerformClick()
+                            frm.gcRateView.SetRowCellValue(0, "Rate", 2.5D)
+                            Answers.Enqueue(DialogResult.Yes)
+                            frm.BtnSave.PerformClick()
+                            frm.CmbBenchmarkCode.EditValue = "QBENCH01"
+                            frm.dtpStartDate.DateTime = day.AddHours(9.5)
+                            frm.dtpEndDate.DateTime = day.AddDays(2)
+                            frm.BtnSearch.PerformClick()
+                            Answers.Enqueue(DialogResult.Yes)
+                            Answers.Enqueue(DialogResult.Yes)
+                            frm.BtnSave.PerformClick()
+                        End Sub)
+        Dim stored As DataRow = Assert.Single(AppServer.Store.Table("aaAAARateBenchmarkSdf").Select("qBenchmarkCode = 'QBENCH01'").Where(Function(r) CDate(r("qDate")).Date = day))
+        Assert.Equal(2.5D, CDec(stored("Rate")))
+    End Sub
+
     ' Portfolio > Restricted Passwords: a blank entry is ignored, two passwords are added to the list
     ' and the server's store, and the one removed leaves both.
     <Fact>
@@ -433,6 +460,26 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(121.75D, CDec(stored("IndexValue")))
         Assert.Equal(4, Messages.Count)
         Assert.StartsWith(MainMdl.MYLanguage.Str_ExistingDataDetected, Messages(2))
+    End Sub
+
+    ' Portfolio > Bond Inflation Index: a day's value added on the business date (the dates already on it,
+    ' so the reset after Save changes nothing) is stored once, however often Save is pressed after.
+    <Fact>
+    Public Sub InflationIndexSavedOnTheBusinessDateIsStoredOnce()
+        SignIn()
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Dim frm As New FormBNDInflationIndex
+        OpenDialog(frm, Sub()
+                            frm.CmbIndexType.EditValue = "CPISG"
+                            frm.BtnSearch.PerformClick()
+                            frm.gcIndexView.SetRowCellValue(0, "IndexValue", 1.375D)
+                            Answers.Enqueue(DialogResult.Yes)
+                            frm.BtnSave.PerformClick()
+                            Answers.Enqueue(DialogResult.Yes)
+                            frm.BtnSave.PerformClick()
+                        End Sub)
+        Dim stored As DataRow = Assert.Single(AppServer.Store.Table("aaBNDInflationIndex").Select("qIndexCode = 'CPISG'").Where(Function(r) CDate(r("HistoryDate")).Date = bizDate.Date))
+        Assert.Equal(1.375D, CDec(stored("IndexValue")))
     End Sub
 
     ' Portfolio > Issue Size: a stock's issue sizes in the range are listed; an edited size survives a
@@ -1247,5 +1294,40 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal({195000D, 195000D, 8550D, 92700D, 110850D}, {"UnitFaceValue", "OSPmtPrincipal", "OSPmtInt", "OvrDueRange1", "OvrDueRange3"}.Select(Function(c) CDec(onOne(c))))
         Dim grown As DataRow = Assert.Single(capitalised)
         Assert.Equal({201000D, 201000D}, {"UnitFaceValue", "OSPmtPrincipal"}.Select(Function(c) CDec(grown(c))))
+    End Sub
+
+    ' Portfolio > Issue Size: after a search, a row added for the next day, which the server holds
+    ' already, is saved over it when the user agrees; the listed day's stored size stays.
+    <Fact>
+    Public Sub IssueSizeAddedOverAStoredDayKeepsTheListedDay()
+        SignIn()
+        Dim listed As New Date(2026, 8, 3), added As New Date(2026, 8, 4)
+        Dim OfDay = Function(day As Date) AppServer.Store.Table("aaAAAIssueSizeSdf").Select().Where(Function(r) Convert.ToString(r("qStockCode")) = "5347" AndAlso CDate(r("HistoryDate")).Date = day).ToArray()
+        AppServer.Store.Insert("aaAAAIssueSizeSdf", "HistoryDate", listed, "qStockCode", "5347", "IssueSize", 100000000D, "KeyInBy", "admin", "KeyInDate", listed)
+        AppServer.Store.Insert("aaAAAIssueSizeSdf", "HistoryDate", added, "qStockCode", "5347", "IssueSize", 200000000D, "KeyInBy", "admin", "KeyInDate", added)
+        Try
+            Dim frm As New FormIssueSize
+            OpenDialog(frm, Sub()
+                                frm.CmbStockCode.EditValue = "5347"
+                                frm.dtpStartDate.DateTime = listed
+                                frm.dtpEndDate.DateTime = listed
+                                frm.BtnSearch.PerformClick()
+                                ' a row typed into the grid's new row for the next day
+                                frm.gcIssueSizeView.AddNewRow()
+                                frm.gcIssueSizeView.SetFocusedRowCellValue("HistoryDate", added)
+                                frm.gcIssueSizeView.SetFocusedRowCellValue("qStockCode", "5347")
+                                frm.gcIssueSizeView.SetFocusedRowCellValue("IssueSize", 250000000D)
+                                frm.gcIssueSizeView.UpdateCurrentRow()
+                                Answers.Enqueue(DialogResult.Yes)
+                                Answers.Enqueue(DialogResult.Yes)
+                                frm.BtnSave.PerformClick()
+                            End Sub)
+            Assert.Equal(MainMdl.MYLanguage.Str_ScriptListSaved, Messages.Last())
+            Assert.Equal(100000000D, CDec(Assert.Single(OfDay(listed))("IssueSize")))
+            Assert.Equal(250000000D, CDec(Assert.Single(OfDay(added))("IssueSize")))
+        Finally
+            AppServer.Store.Delete("aaAAAIssueSizeSdf", "qStockCode", "5347", "HistoryDate", listed)
+            AppServer.Store.Delete("aaAAAIssueSizeSdf", "qStockCode", "5347", "HistoryDate", added)
+        End Try
     End Sub
 End Class

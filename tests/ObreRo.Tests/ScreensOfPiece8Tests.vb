@@ -98,6 +98,31 @@ Public Class ScreensOfPiece8Tests
                                         End Sub)
     End Sub
 
+    ' Edit of a stored chart saved with its calculation basis emptied: the validation refuses it, so
+    ' nothing is reported saved and the entry stays open.
+    <Fact>
+    Public Sub CommissionChartEditRefusedByValidationIsNotReportedSaved()
+        SignIn()
+        Dim category As String = "E" & Guid.NewGuid().ToString("N").Substring(0, 7).ToUpper()
+        AppServer.Store.Insert("_AgentCommChartSdf", "qAgentComCategory", category, "EffectiveDate", "2026-01-02T00:00:00", "Rank", "1", "qCommAssetClass", "EQT", "OvrRate", 1, "CalcBasis", "G", "KeyInBy", "admin", "KeyInDate", "2026-01-02T09:00:00")
+        Dim stillOpen As Boolean = False
+        Dim ucTemp As New UcRAGCommChartSdf
+        Tab(ucTemp, "Commission Chart", Sub()
+                                            Dim view As Views.Grid.GridView = CType(Find(Of GridControl)(ucTemp, "Grid_Data").MainView, Views.Grid.GridView)
+                                            view.FocusedRowHandle = Enumerable.Range(0, view.DataRowCount).First(Function(h) Convert.ToString(view.GetDataRow(h)("qAgentComCategory")) = category)
+                                            OnDialog(Of FormRAGCommChartSdf)(Sub(dialog)
+                                                                                 Find(Of FendarenControls.FendarenLookUpEdit)(dialog, "cmbCalcBasis").SetMyValue("")
+                                                                                 Answers.Enqueue(DialogResult.Yes)
+                                                                                 Press(dialog, "btnSave")
+                                                                                 stillOpen = dialog.Visible
+                                                                             End Sub)
+                                            Click(ucTemp, "BtnEdit")
+                                        End Sub)
+        Assert.Equal({"Confirm Save?"}, Messages.ToArray())
+        Assert.True(stillOpen)
+        Assert.Equal("G", Convert.ToString(StoreRows("_AgentCommChartSdf").Single(Function(r) Convert.ToString(r("qAgentComCategory")) = category)("CalcBasis")))
+    End Sub
+
     <Fact>
     Public Sub TrailerCommissionListsRatesByCategoryAndDeletesOne()
         SignIn()

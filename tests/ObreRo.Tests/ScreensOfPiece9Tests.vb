@@ -312,6 +312,48 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal(3, listed.Select("FundCommCat = '" & category & "'").Length)
     End Sub
 
+    ' A share taken back into the editors and changed keeps the change when another row is
+    ' double-clicked before Add: both changed shares are saved.
+    <Fact>
+    Public Sub AgentPairSpecialKeepsAShareBeingEditedWhenAnotherRowIsDoubleClicked()
+        SignIn()
+        Dim UCRMpairSpecial As New ObreRo.UcRAGAgentMasterSpecialSdf
+        Dim category As String = "E9" & DateTime.Now.Ticks.ToString().Substring(10)
+        OpenTab(UCRMpairSpecial, "Agent Pair Special",
+                Sub()
+                    WhenShown(Of ObreRo.FormRAGAgentMasterSpecialSdf)(
+                        Sub(entry)
+                            Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(entry, "gcAgentMstSpecial")
+                            Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                            Dim doubleClickShare = Sub(agent As String)
+                                                       view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(h) CStr(view.GetRowCellValue(h, "qAgentCode")) = agent)
+                                                       DoubleClickGrid(grid)
+                                                   End Sub
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbCommAssetClass").SetMyValue("UTF")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbFundCommCat").SetMyValue(category)
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbBaseAgent").SetMyValue("AGT01")
+                            Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbCalcBasis").SetMyValue("NAV")
+                            Find(Of CalcEdit)(entry, "calcAgencyRate").EditValue = 0.35
+                            For Each agent In {"AGT01", "AGT02"}
+                                Find(Of FendarenControls.FendarenLookUpEdit)(entry, "cmbEntitledAgent").SetMyValue(agent)
+                                Find(Of CalcEdit)(entry, "CalcOvrRate").EditValue = 0.5
+                                Press(entry, "btnAdd")
+                            Next
+                            doubleClickShare("AGT01")
+                            Find(Of CalcEdit)(entry, "CalcOvrRate").EditValue = 0.7
+                            doubleClickShare("AGT02")
+                            Press(entry, "btnAdd")
+                            doubleClickShare("AGT02")
+                            Find(Of CalcEdit)(entry, "CalcOvrRate").EditValue = 0.3
+                            Press(entry, "btnAdd")
+                            Press(entry, "btnSave")
+                        End Sub)
+                    PressTool(UCRMpairSpecial, "ToolStrip1", "BtnNew")
+                End Sub)
+        Dim stored = FendarenServices.SDFCPService.GetMasterAgentSpecialByBaseAgent("AGT01", "UTF", category)
+        Assert.Equal({"AGT01:0.7", "AGT02:0.3"}, stored.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qAgentCode")) & ":" & CDec(r("OverrideRate")).ToString("0.0###", Globalization.CultureInfo.InvariantCulture)).OrderBy(Function(c) c).ToArray())
+    End Sub
+
     <Fact>
     Public Sub ModelPortfolioListsTheModelsAndOpensTheFundsOfTheOneDoubleClicked()
         SignIn()
@@ -770,5 +812,41 @@ Public Class ScreensOfPiece9Tests
         Return CType(grid.DataSource, DataTable).DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("qUTFTrnID"))).OrderBy(Function(id) id).ToArray()
     End Function
 
+    ' E-Invoice Counter Party list, Duplicate: a counter party whose optional fields (second and third
+    ' address lines, SST number, bank account) are stored empty as null is duplicated under a new code,
+    ' its other fields copied and those left empty.
+    <Fact>
+    Public Sub EInvoiceCounterPartyWithEmptyOptionalFieldsIsDuplicated()
+        SignIn()
+        Dim stamp As String = DateTime.Now.Ticks.ToString().Substring(10)
+        Dim source As String = "NUL" & stamp, copy As String = "DUP" & stamp
+        AppServer.Store.Insert("aaAAAEInvoiceCounterPartySdf", "CounterPartyCode", source, "CounterPartyName", "Gamma Trading", "TIN", "C5550001110",
+                               "RegistrationNo", "200201000003", "Address", "Lot 5, Jalan Gamma", "City", "Kuala Lumpur", "Country", "MY", "MSICCode", "64190",
+                               "IdentityType", "BRN", "EinvoiceFlag", 1, "KeyInBy", "admin", "KeyInDate", New Date(2026, 12, 7))
+        Try
+            Dim list As New ObreRo.UCEInvoiceCPList
+            OpenTab(list, "E-Invoice Counter Party Screen",
+                    Sub()
+                        Dim grid = Find(Of ObreRo.GridUC)(list, "GridUC1")
+                        grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "CounterPartyCode").IndexOf(source)
+                        WhenShown(Of ObreRo.FormEInvoiceCounterPartyDuplicate)(
+                            Sub(dup)
+                                Find(Of TextEdit)(dup, "TxtDupNewCode").Text = copy
+                                Find(Of TextEdit)(dup, "TxtDupNewName").Text = "Gamma Trading Duplicate"
+                                Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(dup, "Wizard")
+                                WizardButton(wizard, wizard.NextText).PerformClick()
+                                WizardButton(wizard, wizard.FinishText).PerformClick()
+                            End Sub)
+                        Find(Of ToolStrip)(grid, "ToolStripMain").Items("ToolStripButton1").PerformClick()
+                    End Sub)
+            Dim stored = FendarenServices.RadarPortFolioService.GetEInvoiceCPByCPCode(copy)
+            Assert.Equal(1, stored.Rows.Count)
+            Assert.Equal({"Gamma Trading Duplicate", "C5550001110", "Lot 5, Jalan Gamma", "64190"}, {stored(0).CounterPartyName, stored(0).TIN, stored(0).Address, stored(0).MSICCode})
+            Assert.True(stored(0).IsNull("Address1"))
+        Finally
+            AppServer.Store.Delete("aaAAAEInvoiceCounterPartySdf", "CounterPartyCode", source)
+            AppServer.Store.Delete("aaAAAEInvoiceCounterPartySdf", "CounterPartyCode", copy)
+        End Try
+    End Sub
 
 End Class

@@ -253,6 +253,38 @@ Public Class SdfServiceScreensTests
         Assert.Equal("admin", CStr(saved("KeyInBy")))
         Assert.Contains(Class_EN_US.Str_RecordFound_Overwrite, Messages)
     End Sub
+    ' Equity Broker, apply to all funds of one company: BRK07 on KLSE is set for company FDR's funds; a
+    ' fund of another company keeps the setting it had for BRK07 on KLSE.
+    <Fact>
+    Public Sub EquityBrokerForAllFundsOfOneCompanyKeepsTheOtherCompanysFundSetting()
+        SignIn()
+        Dim otherFund As String = UniqueCode("OF")
+        Dim veto As String = UniqueCode("V")
+        AppServer.Store.Insert("aaAAAFundSdf", "qFundCode", otherFund, "qCompanyID", "OTHCO", "FundName", "Other Company Fund", "Inactive", 0, "ShadowFlag", 0)
+        AppServer.Store.Insert("FoEqtBrokerPdf", "qCPCode", "BRK07", "qFundCode", otherFund, "qExchgCode", "KLSE", "VetoValues", "V0", "AccNo", "ACC-OTHER", "KeyInBy", "admin", "KeyInDate", New Date(2026, 1, 2))
+        Try
+            Dim screen As New UCEQTBrokerList
+            OpenTab(screen, "EQT Broker List",
+                    Sub()
+                        WhenShown(Of FormEQTBroker)(Sub(f)
+                                                        Find(Of DevExpress.XtraEditors.CheckEdit)(f, "ChkAllFund").Checked = True
+                                                        Find(Of FendarenControls.FendarenLookUpEdit)(f, "cmbFundCompanyID").SetMyValue("FDR")
+                                                        Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbBroker").SetMyValue("BRK07")
+                                                        Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbExchange").SetMyValue("KLSE")
+                                                        Find(Of FendarenControls.FendarenLookUpEdit)(f, "CmbBrokerageCode").SetMyValue(veto)
+                                                        Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtAccNo").Text = "ACC-" & veto
+                                                        Answers.Enqueue(DialogResult.Yes)
+                                                        Press(f, "BtnSave")
+                                                    End Sub)
+                        screen.ToolStrip1.Items("ToolStripButton1").PerformClick()
+                    End Sub)
+            Assert.Equal("ACC-" & veto, CStr(StoreRows("FoEqtBrokerPdf", "qCPCode = 'BRK07' AND qFundCode = 'FUND01' AND qExchgCode = 'KLSE'").Single()("AccNo")))
+            Assert.Equal("ACC-OTHER", CStr(StoreRows("FoEqtBrokerPdf", "qCPCode = 'BRK07' AND qFundCode = '" & otherFund & "' AND qExchgCode = 'KLSE'").Single()("AccNo")))
+        Finally
+            AppServer.Store.Delete("aaAAAFundSdf", "qFundCode", otherFund)
+            AppServer.Store.Delete("FoEqtBrokerPdf", "qCPCode", "BRK07", "qExchgCode", "KLSE")
+        End Try
+    End Sub
     ' PORTFOLIO > Setting > Holiday (SDFCommonService): with Public Holiday on, a click on a day asks for
     ' its description (refused empty) and stores the state's holiday; Load shows it marked with its
     ' description in that year and not in the next.

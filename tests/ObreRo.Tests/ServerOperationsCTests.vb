@@ -92,6 +92,44 @@ Public Class ServerOperationsCTests
         Assert.Equal("P", CStr(listed.Select("AccPolicyNo = '" & lonely & "'").Single()("Status")))
     End Sub
 
+    ' AGENCY > Lodgement > Upload Commission, CADI batch: a line's commission (column L) and
+    ' contribution (column O) are saved as the upload's commission and contribution amounts.
+    <Fact>
+    Public Sub CadiBatchUploadSavesTheCommissionAndContributionOfTheLine()
+        SignIn()
+        Dim policy As String = Unique("CADIPOL")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Unique("cadi-") & ".xlsx")
+        Using book As New ClosedXML.Excel.XLWorkbook()
+            Dim sheet = book.Worksheets.Add("Sheet1")
+            sheet.Cell(1, 1).Value = "Product"
+            sheet.Cell(1, 6).Value = "Policy"
+            sheet.Cell(1, 12).Value = "Commission"
+            sheet.Cell(1, 15).Value = "Contribution"
+            sheet.Cell(2, 1).Value = "AAM"
+            sheet.Cell(2, 2).Value = "NB"
+            sheet.Cell(2, 5).Value = "2026-01-15"
+            sheet.Cell(2, 6).Value = policy
+            sheet.Cell(2, 8).Value = "Cadi Client"
+            sheet.Cell(2, 12).Value = 12.5
+            sheet.Cell(2, 15).Value = 1000
+            book.SaveAs(file)
+        End Using
+        Dim uc As New ObreRo.UcRAGLodgement
+        OpenTab(uc, "Lodgement", Sub()
+                                     WhenShown(Of ObreRo.FormRAGLodgement_Upload)(
+                                         Sub(window)
+                                             ChooseFile(file)
+                                             Press(window, "btnBatchUploadCADI")
+                                             Answers.Enqueue(DialogResult.Yes)
+                                             Press(window, "btnSave")
+                                         End Sub)
+                                     Press(uc, "btnUploadCommision")
+                                 End Sub)
+        Dim saved As DataRow = AppServer.Store.Table("Lod_TranUpload").Select().Single(Function(r) Convert.ToString(r("AccPolicyNo")) = policy)
+        Assert.Equal(12.5D, CDec(saved("CommissionAmount")))
+        Assert.Equal(1000D, CDec(saved("ContributionAmount")))
+    End Sub
+
     ' EQUITY > Corporate Event Declaration > announcements: the ones ticked are deleted and the list
     ' read again no longer has them.
     <Fact>
