@@ -138,7 +138,7 @@ Public Class FormPriceEntry
 
                     ' The check looks at rows the service already holds and at rows still waiting
                     ' in the grid, so the same entry cannot be added twice before saving.
-                    If DTPriceCheck.Rows.Count > 0 OrElse IsPendingPrice(CDate(dtpPriceDate.DateTime.Date), sCheckCode, cmbSource.Text) Then
+                    If DTPriceCheck.Rows.Count > 0 OrElse DTPrice.FindByPriceDateqStockCodeSource(CDate(dtpPriceDate.DateTime.Date), sCheckCode, cmbSource.Text) IsNot Nothing Then
                         MessageBox.Show(MYLanguage.Str_PriceDataAlreadyExistInTheSystem, MYLanguage.Str_RecordExist, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
                         Dim NewRow As dsSDFRateRef.aaAAAPriceSdfRow = DTPrice.NewaaAAAPriceSdfRow
@@ -173,7 +173,7 @@ Public Class FormPriceEntry
                     Dim DTPriceCheck As New dsSDFRateRef.aaAAAPriceSdfDataTable
                     DTPriceCheck = FendarenServices.SDFRateRefService.GetPriceCloseByDateCodeSource(CDate(dtpPriceDate.DateTime.Date), txtValCode.EditValue.ToString, (cmbSource.Text))
 
-                    If DTPriceCheck.Rows.Count > 0 OrElse IsPendingPrice(CDate(dtpPriceDate.DateTime.Date), txtValCode.EditValue.ToString, cmbSource.Text) Then
+                    If DTPriceCheck.Rows.Count > 0 OrElse DTPrice.FindByPriceDateqStockCodeSource(CDate(dtpPriceDate.DateTime.Date), txtValCode.EditValue.ToString, cmbSource.Text) IsNot Nothing Then
                         MessageBox.Show(MYLanguage.Str_PriceDataAlreadyExistInTheSystem, MYLanguage.Str_RecordExist, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
                         Dim NewRow As dsSDFRateRef.aaAAAPriceSdfRow = DTPrice.NewaaAAAPriceSdfRow
@@ -279,13 +279,6 @@ Public Class FormPriceEntry
             End If
         End Try
     End Sub
-
-    Private Function IsPendingPrice(ByVal dtDate As Date, ByVal sCode As String, ByVal sSource As String) As Boolean
-        For Each DTRow As dsSDFRateRef.aaAAAPriceSdfRow In DTPrice
-            If DTRow.PriceDate = dtDate AndAlso DTRow.qStockCode = sCode AndAlso DTRow.Source = sSource Then Return True
-        Next
-        Return False
-    End Function
 
     Private Sub SELDALIX_CallProcessFundPriceAPI()
         Try

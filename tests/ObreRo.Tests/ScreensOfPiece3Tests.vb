@@ -828,6 +828,50 @@ Public Class ScreensOfPiece3Tests
                                       End Sub)
     End Sub
 
+    ' Portfolio Fund SDF, Edit of FUND01: the fund wizard ticks the fund's charges, and not a charge type
+    ' whose code only begins with one of them.
+    <Fact>
+    Public Sub FundWizardTicksOnlyTheChargesOfTheFund()
+        SignIn()
+        AppServer.Store.Insert("BoAAAChargesCode", "qChargesType", "BRKFEE2", "Description", "Brokerage fee, second rate")
+        Dim ticked As String() = Nothing
+        Dim oUC As New UCFundList
+        Try
+            OpenTab(oUC, "Portfolio Fund SDF", Sub()
+                                                   Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
+                                                   grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("FUND01")
+                                                   WhenShown(Of FormFundWizard)(Sub(f)
+                                                                                    Dim charges = Find(Of CheckedListBoxControl)(f, "CmbCharges")
+                                                                                    ticked = charges.Items.Cast(Of DevExpress.XtraEditors.Controls.CheckedListBoxItem)().Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) CStr(i.Value)).ToArray()
+                                                                                End Sub)
+                                                   grid._ToolBar.Items("ToolStripButton3").PerformClick()
+                                               End Sub)
+            Assert.Contains("BRKFEE", ticked)
+            Assert.DoesNotContain("BRKFEE2", ticked)
+        Finally
+            AppServer.Store.Delete("BoAAAChargesCode", "qChargesType", "BRKFEE2")
+        End Try
+    End Sub
+
+    ' Global Setting: a date setting stored in a form the screen cannot read shows the error and no date;
+    ' saving the other settings leaves that stored date as it was.
+    <Fact>
+    Public Sub GlobalSettingSaveKeepsADateItCouldNotRead()
+        SignIn()
+        AppServer.Store.Insert("_Setting", "S_Name", "G6YearEndDate", "S_Value", "2025-12-31", "S_Type", "GLOBAL", "S_SC_ID", 22, "S_ST_ID", 4, "S_Title", "Year end", "S_CaptionLine", "", "S_PutLineAfter", 0)
+        Try
+            Dim f As New FormGlobalSetting()
+            OpenDialog(f, Sub()
+                              Answers.Enqueue(DialogResult.Yes)
+                              Press(f, "BtnOK")
+                          End Sub)
+            Assert.Equal({MainMdl.MYLanguage.Str_ErrorLoadDateFormat, MainMdl.MYLanguage.Str_AreYouSureSave, MainMdl.MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
+            Assert.Equal("2025-12-31", Convert.ToString(StoreRows("_Setting").Single(Function(r) Convert.ToString(r("S_Name")) = "G6YearEndDate")("S_Value")))
+        Finally
+            AppServer.Store.Delete("_Setting", "S_Name", "G6YearEndDate")
+        End Try
+    End Sub
+
     ' ---- Helpers ----
 
     ''' <summary>Opens a look-up's list with its own button (which loads it) and picks the value.</summary>
@@ -868,48 +912,4 @@ Public Class ScreensOfPiece3Tests
     Private Shared Function StoreRows(ByVal table As String) As DataRow()
         Return AppServer.Store.Table(table).Select()
     End Function
-
-    ' Portfolio Fund SDF, Edit of FUND01: the fund wizard ticks the fund's charges, and not a charge type
-    ' whose code only begins with one of them.
-    <Fact>
-    Public Sub FundWizardTicksOnlyTheChargesOfTheFund()
-        SignIn()
-        AppServer.Store.Insert("BoAAAChargesCode", "qChargesType", "BRKFEE2", "Description", "Brokerage fee, second rate")
-        Dim ticked As String() = Nothing
-        Dim oUC As New UCFundList
-        Try
-            OpenTab(oUC, "Portfolio Fund SDF", Sub()
-                                                   Dim grid As ObreRo.GridUC = Find(Of ObreRo.GridUC)(oUC, "GridUC1")
-                                                   grid._GridView.FocusedRowHandle = ListedIn(grid._Grid, "qFundCode").IndexOf("FUND01")
-                                                   WhenShown(Of FormFundWizard)(Sub(f)
-                                                                                    Dim charges = Find(Of CheckedListBoxControl)(f, "CmbCharges")
-                                                                                    ticked = charges.Items.Cast(Of DevExpress.XtraEditors.Controls.CheckedListBoxItem)().Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) CStr(i.Value)).ToArray()
-                                                                                End Sub)
-                                                   grid._ToolBar.Items("ToolStripButton3").PerformClick()
-                                               End Sub)
-            Assert.Contains("BRKFEE", ticked)
-            Assert.DoesNotContain("BRKFEE2", ticked)
-        Finally
-            AppServer.Store.Delete("BoAAAChargesCode", "qChargesType", "BRKFEE2")
-        End Try
-    End Sub
-
-    ' Global Setting: a date setting stored in a form the screen cannot read shows the error and no date;
-    ' saving the other settings leaves that stored date as it was.
-    <Fact>
-    Public Sub GlobalSettingSaveKeepsADateItCouldNotRead()
-        SignIn()
-        AppServer.Store.Insert("_Setting", "S_Name", "G6YearEndDate", "S_Value", "2025-12-31", "S_Type", "GLOBAL", "S_SC_ID", 22, "S_ST_ID", 4, "S_Title", "Year end", "S_CaptionLine", "", "S_PutLineAfter", 0)
-        Try
-            Dim f As New FormGlobalSetting()
-            OpenDialog(f, Sub()
-                              Answers.Enqueue(DialogResult.Yes)
-                              Press(f, "BtnOK")
-                          End Sub)
-            Assert.Equal({MainMdl.MYLanguage.Str_ErrorLoadDateFormat, MainMdl.MYLanguage.Str_AreYouSureSave, MainMdl.MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
-            Assert.Equal("2025-12-31", Convert.ToString(AppServer.Store.Table("_Setting").Select().Single(Function(r) Convert.ToString(r("S_Name")) = "G6YearEndDate")("S_Value")))
-        Finally
-            AppServer.Store.Delete("_Setting", "S_Name", "G6YearEndDate")
-        End Try
-    End Sub
 End Class

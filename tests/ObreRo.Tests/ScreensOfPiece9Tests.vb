@@ -785,33 +785,6 @@ Public Class ScreensOfPiece9Tests
         Assert.All(booked, Sub(r) Assert.Equal("UB 2031-06-09", CStr(r("qTrnCode")) & " " & CDate(r("TradeDate")).ToString("yyyy-MM-dd")))
     End Sub
 
-    ''' <summary>Runs the step with the end of day integration marked completed (the company setting the
-    ''' UTF order screens check), then marks it as before.</summary>
-    Private Shared Sub WithEndOfDayCompleted(ByVal stepToRun As Action)
-        Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'EODCompleted_OP_UW'")(0)
-        Dim before As Object = setting("S_Value")
-        setting("S_Value") = "True"
-        Try
-            stepToRun()
-        Finally
-            setting("S_Value") = before
-        End Try
-    End Sub
-
-    ''' <summary>Ticks the orders' rows in the grid, one after the other, as the user would.</summary>
-    Private Shared Sub TickOrders(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal ParamArray trnIDs() As String)
-        Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
-        Dim rows As DataTable = CType(grid.DataSource, DataTable)
-        For Each id As String In trnIDs
-            view.SelectRow(view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qUTFTrnID = '" & id & "'")(0))))
-        Next
-    End Sub
-
-    ''' <summary>The order IDs the grid shows (its filter applied), in order.</summary>
-    Private Shared Function PendingIDs(ByVal grid As DevExpress.XtraGrid.GridControl) As String()
-        Return CType(grid.DataSource, DataTable).DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("qUTFTrnID"))).OrderBy(Function(id) id).ToArray()
-    End Function
-
     ' E-Invoice Counter Party list, Duplicate: a counter party whose optional fields (second and third
     ' address lines, SST number, bank account) are stored empty as null is duplicated under a new code,
     ' its other fields copied and those left empty.
@@ -849,4 +822,30 @@ Public Class ScreensOfPiece9Tests
         End Try
     End Sub
 
+    ''' <summary>Runs the step with the end of day integration marked completed (the company setting the
+    ''' UTF order screens check), then marks it as before.</summary>
+    Private Shared Sub WithEndOfDayCompleted(ByVal stepToRun As Action)
+        Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'EODCompleted_OP_UW'")(0)
+        Dim before As Object = setting("S_Value")
+        setting("S_Value") = "True"
+        Try
+            stepToRun()
+        Finally
+            setting("S_Value") = before
+        End Try
+    End Sub
+
+    ''' <summary>Ticks the orders' rows in the grid, one after the other, as the user would.</summary>
+    Private Shared Sub TickOrders(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal ParamArray trnIDs() As String)
+        Dim view = CType(grid.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+        Dim rows As DataTable = CType(grid.DataSource, DataTable)
+        For Each id As String In trnIDs
+            view.SelectRow(view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qUTFTrnID = '" & id & "'")(0))))
+        Next
+    End Sub
+
+    ''' <summary>The order IDs the grid shows (its filter applied), in order.</summary>
+    Private Shared Function PendingIDs(ByVal grid As DevExpress.XtraGrid.GridControl) As String()
+        Return CType(grid.DataSource, DataTable).DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("qUTFTrnID"))).OrderBy(Function(id) id).ToArray()
+    End Function
 End Class

@@ -54,7 +54,7 @@ Namespace DevExpress.XtraPrinting
             PrintOutput.WriteSheet(fileName, Rows, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
         End Sub
 
-        ''' <summary>The preview window last shown for this printing system.</summary>
+        ''' <summary>The preview window ShowPreview last showed for this printing system.</summary>
         Friend Property PreviewForm As System.Windows.Forms.Form
 
         Public Sub ShowPreview()
@@ -64,7 +64,7 @@ Namespace DevExpress.XtraPrinting
 
         Public Sub ShowPreviewDialog()
             EnsureRows()
-            PreviewForm = PrintOutput.Preview(Rows, True)
+            PrintOutput.Preview(Rows, True)
         End Sub
     End Class
 End Namespace
