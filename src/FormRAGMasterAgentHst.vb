@@ -165,8 +165,9 @@ Public Class FormRAGMasterAgentHst
                 ' dropdown is opened.
                 Select Case sender.Name
                     Case "CmbAgentCode", "CmbSubAgentCode", "CmbLstLinkAgentCode"
-                        Dim objForm = New FormAgent
-                        objForm.ShowDialog()
+                        Using objForm = New FormAgent
+                            objForm.ShowDialog()
+                        End Using
                 End Select
 
             End If
