@@ -292,7 +292,7 @@ Partial Class FormRAGProcessSequenceSDF
         'gccRootScriptID
         '
         Me.gccRootScriptID.Caption = "gccRootScriptID"
-        Me.gccRootScriptID.FieldName = "qScriptID"
+        Me.gccRootScriptID.FieldName = "RootScript"
         Me.gccRootScriptID.MinWidth = 23
         Me.gccRootScriptID.Name = "gccRootScriptID"
         Me.gccRootScriptID.Visible = True

@@ -226,7 +226,7 @@ Partial Class FormSDFProcessSequence
         'gccRootScriptID
         '
         Me.gccRootScriptID.Caption = "gccRootScriptID"
-        Me.gccRootScriptID.FieldName = "qScriptID"
+        Me.gccRootScriptID.FieldName = "RootScript"
         Me.gccRootScriptID.MinWidth = 17
         Me.gccRootScriptID.Name = "gccRootScriptID"
         Me.gccRootScriptID.Visible = True
