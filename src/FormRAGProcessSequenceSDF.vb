@@ -158,7 +158,7 @@ Public Class FormRAGProcessSequenceSDF
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
-            DTS = gcScriptListSelected.DataSource
+            If gcScriptListSelected.DataSource IsNot Nothing Then DTS = gcScriptListSelected.DataSource
             DTS.AcceptChanges()
 
             If FendarenServiceRef.FendarenServices.SDFCPService.UpdateProcessSequenceSdf(
@@ -329,7 +329,7 @@ Public Class FormRAGProcessSequenceSDF
             Dim view As GridView = gvScriptListSelected
             view.GridControl.Focus()
             Dim hnd As Integer = view.FocusedRowHandle
-            If hnd >= view.DataRowCount - 1 Then Return
+            If hnd < 0 OrElse hnd >= view.DataRowCount - 1 Then Return
             Dim row1 As DataRow = view.GetDataRow(hnd)
             Dim row2 As DataRow = view.GetDataRow(hnd + 1)
             Dim o1 As Object = row1(sScriptID)
