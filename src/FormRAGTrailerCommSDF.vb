@@ -78,8 +78,9 @@ Public Class FormRAGTrailerCommSDF
                     Case "CMBRANK"
                         ShowNewRecord("I_AgentRankSdf")
                     Case "CMBTHCHARGECODE"
-                        Dim MyForm As New FormRAGChargeCodeSDF
-                        MyForm.ShowDialog()
+                        Using MyForm As New FormRAGChargeCodeSDF
+                            MyForm.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
