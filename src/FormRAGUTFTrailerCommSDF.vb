@@ -192,7 +192,7 @@ Public Class FormRAGUTFTrailerCommSDF
                     'add new
                     UTFTrailerCommCalsavoDt = FendarenServices.SDFCPService.GetUTFTrailerCommByDateAgentCommNUTFComm(CDate(dtpEffectiveDate.EditValue), CmbAgentCom.EditValue, cmbUTFCommCat.EditValue)
                     ' An existing row for the same date and both categories blocks the insert.
-                    If UTFTrailerCommCalsavoDt.Rows.Count = 1 Then
+                    If UTFTrailerCommCalsavoDt.Rows.Count >= 1 Then
                         ' In the format, {4} is the line break between fields and {5} is the date
                         ' as day, short month name and four-digit year.
                         MessageBox.Show(String.Format("Effective Date : {5}{4}Agent Comm Category : {2}{4}Rank : {3}{4}UTF Comm Category : {6}{4}", "", "", CmbAgentCom.EditValue, 0, vbNewLine, dtpEffectiveDate.DateTime.ToString("dd-MMM-yyyy"), cmbUTFCommCat.EditValue) + "already exist in the system!", "Unable to Save!", MessageBoxButtons.OK, MessageBoxIcon.Error)
