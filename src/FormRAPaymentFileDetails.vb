@@ -54,7 +54,7 @@ Public Class FormRAPaymentFileDetails
 
 
                 ' Only the exact text N/A is highlighted. Any other value is drawn black on white.
-                If gvPaymentUpload.GetRowCellValue(e.RowHandle, "qID") = "N/A" Then
+                If "N/A".Equals(gvPaymentUpload.GetRowCellValue(e.RowHandle, "qID")) Then
                     e.Appearance.BackColor = Color.OrangeRed
                     e.Appearance.ForeColor = Color.White
                 Else
