@@ -103,6 +103,7 @@ Public Class FormRARiskyRegion
                     dtCheck = FendarenServiceRef.FendarenServices.UtilityService.GetLookUpData(
                         "qCountryID", "AML_RiskyRegion", Nothing, " qCountryID='" & SqlEscape(countryId) & "' ", Nothing, Nothing)
                 Catch
+                    Throw
                 End Try
 
                 If dtCheck IsNot Nothing AndAlso dtCheck.Rows.Count > 0 Then
