@@ -129,7 +129,7 @@ Public Class FormRBBndImpairment
                     RadarBondService.BondEVT(.qMasterID, "", .qFundCode, .qStockCode, dtpImpairDate.DateTime, "BX", "", _
                     v_dblNewUnit, v_dblNewUnit, v_dblNewPrice, .PurchaseYTM, v_dblNewProceed, v_dblNewProceed, v_dblNewRealisedGain, _
                     dtpImpairDate.DateTime, dtpImpairDate.DateTime, dtpImpairDate.DateTime, "", .ParcelID, _
-                    0, _
+                    v_dblNewRealisedCost, _
                     "0", 0, UtilityService.GetBoBizDate(0, 0), SecurityManager.CurrentUser.U_ID, 0, "N/A", v_strComment, _
                         .LCD, .NCD, .ExchgRate, 0, 0, 0, 0, 0, .qInvType)
 
