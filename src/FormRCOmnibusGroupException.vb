@@ -120,9 +120,9 @@ Public Class FormRCOmnibusGroupException
     End Sub
 
     Private Sub btnExcelUpload_Click(sender As Object, e As EventArgs) Handles btnExcelUpload.Click
+        Dim xlWorkBook As Excel.Workbook = Nothing
+        Dim xlWorkSheet As Excel.Worksheet = Nothing
         Try
-            Dim xlWorkBook As Excel.Workbook
-            Dim xlWorkSheet As Excel.Worksheet
             Dim CashAvaDT As New RS_RadarCash.DsProCshFo.sp_GenRCSODCashAvailableDataTable
             Dim strFilename As String
             Dim TempDTRow As DataRow
@@ -351,6 +351,9 @@ Public Class FormRCOmnibusGroupException
                 releaseObject(xlWorkSheet)
                 releaseObject(xlWorkBook)
                 releaseObject(xlApp)
+                xlWorkSheet = Nothing
+                xlWorkBook = Nothing
+                xlApp = Nothing
 
 
                 If dt.Rows.Count > 0 Then
@@ -501,9 +504,14 @@ Public Class FormRCOmnibusGroupException
             ' The exception is passed to the policy and not rethrown, and the Excel instance is
             ' then shut down.
             ExceptionPolicy.HandleException(ex, "PresentationPolicy")
-            xlApp.Workbooks.Close()
-            xlApp.Quit()
-            releaseObject(xlApp)
+            If xlApp IsNot Nothing Then
+                xlApp.Workbooks.Close()
+                xlApp.Quit()
+                If xlWorkSheet IsNot Nothing Then releaseObject(xlWorkSheet)
+                If xlWorkBook IsNot Nothing Then releaseObject(xlWorkBook)
+                releaseObject(xlApp)
+                xlApp = Nothing
+            End If
         End Try
     End Sub
 
@@ -671,9 +679,9 @@ Public Class FormRCOmnibusGroupException
         If e.Column.FieldName = "qCshType" Then
 
             ' This needs GetCshCounterParty to return at least one row for the row's institution.
-            ' The code is built with the global currency, not the row's own currency.
+            ' The code is built with the currency of the row's current security code.
             Dim strCashType = FendarenServices.SDFCashService.GetCshCounterParty(gv.GetRowCellValue(e.RowHandle, "qCPCode"))(0).CshCP
-            Dim strSecCode As String = gv.GetRowCellValue(e.RowHandle, "qCshType") + "*" + FendarenServices.UtilityService.GetGlobalCurrency + "*" + strCashType
+            Dim strSecCode As String = gv.GetRowCellValue(e.RowHandle, "qCshType") + "*" + FendarenServices.UtilityService.GetStockCurrency(gv.GetRowCellValue(e.RowHandle, "qStockCode")) + "*" + strCashType
             If FendarenServices.UtilityService.CheckRecExist("qStockCode", strSecCode, "aaAAASecuritySdf", "") = True Then
                 ' Setting qStockCode from here raises this handler again for "qStockCode", which
                 ' copies the code to the whole settle group and recomputes their maturity dates.
@@ -692,7 +700,7 @@ Public Class FormRCOmnibusGroupException
         If e.Column.FieldName = "qCPCode" Then
 
             Dim strCashType = FendarenServices.SDFCashService.GetCshCounterParty(gv.GetRowCellValue(e.RowHandle, "qCPCode"))(0).CshCP
-            Dim strSecCode As String = gv.GetRowCellValue(e.RowHandle, "qCshType") + "*" + FendarenServices.UtilityService.GetGlobalCurrency + "*" + strCashType
+            Dim strSecCode As String = gv.GetRowCellValue(e.RowHandle, "qCshType") + "*" + FendarenServices.UtilityService.GetStockCurrency(gv.GetRowCellValue(e.RowHandle, "qStockCode")) + "*" + strCashType
             If FendarenServices.UtilityService.CheckRecExist("qStockCode", strSecCode, "aaAAASecuritySdf", "") = True Then
                 gv.SetRowCellValue(e.RowHandle, "qStockCode", strSecCode)
             Else
