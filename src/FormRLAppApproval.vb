@@ -142,11 +142,11 @@ Public Class FormRLAppApproval
             If dtLonAppMst.Rows.Count = 1 Then
                 drLonAppMst = dtLonAppMst.Rows(0)
                 txtLoanAccCode.Text = drLonAppMst.qLoanAccCode
-                ' An "Other" type is stored as "Other-" plus the free text (see SaveApp). The
-                ' second hyphen-separated piece fills the free-text box.
+                ' An "Other" type is stored as "Other-" plus the free text (see SaveApp). All
+                ' text after the first hyphen fills the free-text box.
                 If Strings.Left(drLonAppMst.LoanType, 5) = "Other" Then
                     cmbLoanType.EditValue = "Other"
-                    txtOthLoanType.Text = drLonAppMst.LoanType.Split("-")(1)
+                    txtOthLoanType.Text = drLonAppMst.LoanType.Split(New Char() {"-"c}, 2)(1)
                 Else
                     cmbLoanType.EditValue = drLonAppMst.LoanType
                 End If
@@ -194,7 +194,7 @@ Public Class FormRLAppApproval
 
                     If Strings.Left(drLoanApp.LoanType, 5) = "Other" Then
                         cmbLoanType.EditValue = "Other"
-                        txtOthLoanType.Text = drLoanApp.LoanType.Split("-")(1)
+                        txtOthLoanType.Text = drLoanApp.LoanType.Split(New Char() {"-"c}, 2)(1)
                     Else
                         cmbLoanType.EditValue = drLoanApp.LoanType
                     End If
