@@ -203,8 +203,12 @@ Partial Public Class FormRLApplicationSdf
         dtLoanApp = FendarenServices.RadarLoanService.GetLoanAppDetails(Me.txtLoanAccCode.Text)
 
         Dim drLoanApp As RS_RadarLoan.DSProLonBo.BoLonApplicationSdfRow
-        ' The key typed in the box decides whether this is an update. If the code already exists,
-        ' its row is edited in place and keeps its current Status.
+        ' The key typed in the box decides whether this is an update. A new application whose code
+        ' already exists is refused; an opened one has its row edited in place, keeping its Status.
+        If dtLoanApp.Rows.Count = 1 AndAlso m_sLoanAccCode = "" Then
+            MessageBox.Show("Loan account code " & Me.txtLoanAccCode.Text & " already exists.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         If dtLoanApp.Rows.Count = 1 Then 'Existing Loan App
             drLoanApp = dtLoanApp.Item(0)
         Else 'New Loan App
@@ -244,9 +248,9 @@ Partial Public Class FormRLApplicationSdf
         drLoanApp.LeadDayNft = CInt(Me.txtLeadDayNft.Text)
         drLoanApp.qCountryCal = Me.cmbCountryCal.EditValue
         drLoanApp.AccPolicy = Me.txtAccPolicy.Text
-        ' Only index 0 saves False. Index 1, and also no selection (-1), save True.
-        If Me.cmbCollateral.SelectedIndex = 0 Then drLoanApp.CollateralFlag = False Else drLoanApp.CollateralFlag = True
-        If Me.cmbLoanCallable.SelectedIndex = 0 Then drLoanApp.LoanCallable = False Else drLoanApp.LoanCallable = True
+        ' Only index 1 saves True. Index 0, and also no selection (-1), save False.
+        If Me.cmbCollateral.SelectedIndex = 1 Then drLoanApp.CollateralFlag = True Else drLoanApp.CollateralFlag = False
+        If Me.cmbLoanCallable.SelectedIndex = 1 Then drLoanApp.LoanCallable = True Else drLoanApp.LoanCallable = False
         drLoanApp.OtherTerms = Me.mmOtherTerms.Text
         drLoanApp.Remarks = Me.mmRemarks.Text
         drLoanApp.HoldingBasis = Me.cmbHoldingBasis.SelectedIndex - 1
@@ -325,13 +329,13 @@ Partial Public Class FormRLApplicationSdf
 
                 If Strings.Left(.LoanPurpose, 5) = "Other" Then
                     Me.cmbLoanPurpose.EditValue = "Other"
-                    Me.txtOthLoanPurpose.Text = .LoanPurpose.Split("-")(1)
+                    Me.txtOthLoanPurpose.Text = .LoanPurpose.Split(New Char() {"-"c}, 2)(1)
                 Else
                     Me.cmbLoanPurpose.EditValue = .LoanPurpose
                 End If
                 If Strings.Left(.LoanType, 5) = "Other" Then
                     Me.cmbLoanType.EditValue = "Other"
-                    Me.txtOthLoanType.Text = .LoanType.Split("-")(1)
+                    Me.txtOthLoanType.Text = .LoanType.Split(New Char() {"-"c}, 2)(1)
                 Else
                     Me.cmbLoanType.EditValue = .LoanType
                 End If
