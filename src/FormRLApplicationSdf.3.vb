@@ -265,6 +265,7 @@ Partial Public Class FormRLApplicationSdf
                         ' After the borrower dialog closes, the code read back from it is set as
                         ' the combo value.
                         frm.GetBorrowerCode(sBorrowerCode)
+                        frm.Dispose()
                         cmbBorrower.SetMyValue(sBorrowerCode)
                     Case "CMBSECAGENTCODE"
                         Dim frm As New FormRLSecAgentSdf()
@@ -272,6 +273,7 @@ Partial Public Class FormRLApplicationSdf
                         ' Same pattern as the borrower: after the dialog closes, the agent code
                         ' read back from it is set as the combo value.
                         frm.GetSecAgentCode(sSecAgentCode)
+                        frm.Dispose()
                         cmbSecAgentCode.SetMyValue(sSecAgentCode)
                 End Select
             End If
