@@ -1337,7 +1337,7 @@ Partial Class FormRLApplicationSdf
         Me.dtpEstCloseDate.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Clear)})
         Me.dtpEstCloseDate.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.dtpEstCloseDate.Size = New System.Drawing.Size(150, 20)
-        Me.dtpEstCloseDate.TabIndex = 31
+        Me.dtpEstCloseDate.TabIndex = 32
         '
         'dtpAgreementDate
         '
