@@ -136,6 +136,7 @@ Public Class FormRLBorrowerSdf
                 ' one row.
                 If m_sBorrowerCode = "" Then
                     Dim drNewBorrower As FendarenServiceRef.RS_RadarLoan.DSProLonBo.BoLonBorrowerSdfRow
+                    DTBorrower.Clear()
                     drNewBorrower = DTBorrower.NewBoLonBorrowerSdfRow
 
                     drNewBorrower.qBorrowerCode = txtBorrowerCode.Text
