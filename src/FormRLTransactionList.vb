@@ -215,8 +215,10 @@ Public Class FormRLTransactionList
             ' Only ticked rows go to the reversal, and the Select column is what the grid's tick
             ' column binds to.
             dt.DefaultView.RowFilter = "Select = True"
+            Dim dtSelected As DataTable = dt.DefaultView.ToTable
+            dt.DefaultView.RowFilter = ""
 
-            If (FendarenServices.RadarLoanService.ReverseLoanEvent(dt.DefaultView.ToTable, dtpRevAccDate.EditValue, dtpRevDate.EditValue)) Then
+            If (FendarenServices.RadarLoanService.ReverseLoanEvent(dtSelected, dtpRevAccDate.EditValue, dtpRevDate.EditValue)) Then
                 Call MessageBox.Show("Reversal Done!", "Loan Transaction Reversal", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' After a successful reversal, filters reset to their defaults and the grid is
                 ' cleared. A False result leaves the screen unchanged.
