@@ -78,6 +78,8 @@ Public Class FormRPBudgetWiz
                     txtDesc.Text = DT(0).Description
                     txtValue.EditValue = DT(0).Value
 
+                Else
+                    M_bNewRecord = True
                 End If
             End If
         Catch ex As Exception
@@ -138,6 +140,7 @@ Public Class FormRPBudgetWiz
                 DT(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                 DT(0).KeyInBy = SecurityManager.CurrentUser.U_ID
             Else
+                DT.Rows.Clear()
                 Dim dr As RS_SDFGeneral.dsSDFGeneral._BudgetRow = DT.New_BudgetRow
                 dr.qBudgetCode = txtBudgetCode.EditValue.ToString
                 dr.Year = txtYear.EditValue.ToString
