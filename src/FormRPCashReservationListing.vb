@@ -197,7 +197,7 @@ Public Class FormRPCashReservationListing
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
-        If DTCsh.Rows.Count > 0 Then
+        If DTCsh IsNot Nothing AndAlso DTCsh.Rows.Count > 0 Then
             Dim iCount As Integer = 0
             For index As Integer = 0 To DTCsh.Rows.Count - 1
                 If DTCsh(index)("Select") = True Then
