@@ -13,6 +13,7 @@ Public Class FormRPCashTranListing
     ''' </summary>
     Private dtBoBizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Private DTCsh As New DataTable
+    Private bTranSelected As Boolean = False
 
     Public StrMsgCashTrnListingSelectOneRow As String = ""
     Public StrMsgHdrCashTrnListingSelectOneRow As String = ""
@@ -124,6 +125,7 @@ Public Class FormRPCashTranListing
             End If
 
             DTCsh = FendarenServiceRef.FendarenServices.RadarCashService.GetCashTrnListingByFundAndDate(szFundCode, dtTrad)
+            bTranSelected = False
 
             gcCshTrn.DataSource = DTCsh
             For i = 0 To DTCsh.Rows.Count - 1
@@ -157,9 +159,10 @@ Public Class FormRPCashTranListing
 
             ' This filter narrows DefaultView to the focused row, and ReturnSelectedTran hands
             ' back DefaultView. Rows sharing the same ID, stock code and trade date text would all
-            ' be returned. CStr on a date follows the current culture.
-            DTCsh.DefaultView.RowFilter = "qEventTrxID ='" & sTradeID & "'" & " and qStockCode ='" & sStockCode & "'" & " and TradeDate ='" & CStr(dTradeDate) & "'"
+            ' be returned. The date literal is written in the invariant culture.
+            DTCsh.DefaultView.RowFilter = "qEventTrxID ='" & Replace(sTradeID, "'", "''") & "'" & " and qStockCode ='" & Replace(sStockCode, "'", "''") & "'" & " and TradeDate = #" & dTradeDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
+            bTranSelected = True
             Me.Close()
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then Throw
@@ -168,10 +171,9 @@ Public Class FormRPCashTranListing
 
     Public Function ReturnSelectedTran() As DataTable
         Dim dt As New DataTable
-        ' Cancel sets DTCsh to Nothing, so callers get Nothing. If List was never clicked, they
-        ' get the empty initial table. Closing any other way without Edit returns the whole
-        ' unfiltered listing.
-        If (DTCsh Is Nothing) Then
+        ' Cancel sets DTCsh to Nothing, so callers get Nothing. Closing any other way without
+        ' Edit also returns Nothing.
+        If (DTCsh Is Nothing OrElse Not bTranSelected) Then
             ReturnSelectedTran = Nothing
         Else
             ReturnSelectedTran = DTCsh.DefaultView.ToTable
