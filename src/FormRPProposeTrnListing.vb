@@ -376,11 +376,11 @@ Public Class FormRPProposeTrnListing
             DTDeal(i)("Selection") = False
             DTDeal(i)("New") = False
             DTDeal(i)("Adjustment") = 0
-            ' CashType is the first three characters of qStockCode, which requires the code to be
-            ' at least three characters long. The Injection below is rounded up with
+            ' CashType is up to the first three characters of qStockCode, and empty when the code
+            ' is empty. The Injection below is rounded up with
             ' GetRoundNumList: FaceValue 1,012,500 less principal 1,000,000 less interest 2,450 is
             ' 10,050, which becomes 11,000 with RoundMultiple 1000.
-            DTDeal(i)("CashType") = DTDeal(i)("qStockCode").ToString.Substring(0, 3)
+            DTDeal(i)("CashType") = Strings.Left(DTDeal(i)("qStockCode").ToString, 3)
 
             ' Higher
             DTDeal(i)("Injection") = Math.Round(GetRoundNumList(DTDeal(i)("FaceValue") - DTDeal(i)("MaturityPrinciple") - DTDeal(i)("InterestRM")), 2, MidpointRounding.AwayFromZero)
@@ -477,7 +477,7 @@ Public Class FormRPProposeTrnListing
                         Dim trimChars() As Char = {"%"c, " "c}
                         rateValue = rateValue.TrimStart(trimChars)
                         Dim bankcpcode As String = FendarenServices.SDFCashService.GetCshCounterParty(CStr(.GetRowCellValue(i, "qCPCode")))(0).CshCP
-                        stockDefaultStockCde = .GetRowCellValue(i, "CashType") + "*" + FendarenServices.UtilityService.GetGlobalCurrency() + "*" + bankcpcode
+                        stockDefaultStockCde = .GetRowCellValue(i, "CashType") + "*" + .GetRowCellValue(i, "SettCurrency") + "*" + bankcpcode
 
                         ' A missing security aborts the whole save at this row, with the same
                         ' partial-save effect as a missing bank account.
