@@ -127,6 +127,7 @@ Public Class FormRPReversePreMatureList
     Private Sub showGrid()
         Try
             GridControl1.DataSource = Nothing
+            btnReverse.Enabled = False
             Dim dt As New DataTable
             ' Passes the chosen date and also the value GetWeekDay returns for it with offset -1.
             dt = FendarenServices.CashService.GetUpliftmentListing(cmbFundCode.Text, CDate(dePreMatureDate.EditValue.ToString), FendarenServices.UtilityService.GetWeekDay(CDate(dePreMatureDate.EditValue.ToString), -1))
@@ -143,10 +144,8 @@ Public Class FormRPReversePreMatureList
         End Try
     End Sub
     Private Sub GridView1_SelectionChanged(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs) Handles GridView1.SelectionChanged
-        ' Only Init disables the button again, so clearing the selection leaves it enabled.
-        If GridView1.SelectedRowsCount > 0 Then
-            btnReverse.Enabled = True
-        End If
+        ' The button follows the selection, so clearing it disables the button again.
+        btnReverse.Enabled = GridView1.SelectedRowsCount > 0
     End Sub
     Private Sub btnReverse_Click(sender As Object, e As EventArgs) Handles btnReverse.Click
         If MessageBox.Show("Are you sure to reverse related upliftment record?", MYLanguage.Str_AreYouSure, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
@@ -168,10 +167,9 @@ Public Class FormRPReversePreMatureList
                     Throw
                 End If
             End Try
+            ' Runs after success and after an exception the policy does not rethrow.
+            Me.Close()
         End If
-        ' Runs on every path: after the user answers No, after success, and after an exception the
-        ' policy does not rethrow.
-        Me.Close()
     End Sub
 
 
