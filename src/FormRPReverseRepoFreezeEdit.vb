@@ -90,11 +90,11 @@ Public Class FormRPReverseRepoFreezeEdit
     End Sub
 
     Private Sub cmbFundCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbFundCode.EditValueChanged
-        ' Update is enabled after the fill, so it stays on even when FillGridviewRE found no RE
-        ' rows and turned it off. btnUpdate_Click still checks dtFreeze for rows.
+        ' Update follows the placement grid after the fill, so it stays off when FillGridviewRE
+        ' found no RE rows. btnUpdate_Click still checks dtFreeze for rows.
         If (cmbFundCode.Text <> "" And dePlacementDate.Text <> "") Then
             FillGridviewRE()
-            btnUpdate.Enabled = True
+            btnUpdate.Enabled = gcRecord.Enabled
         Else
             btnUpdate.Enabled = False
         End If
@@ -103,7 +103,7 @@ Public Class FormRPReverseRepoFreezeEdit
     Private Sub dePlacementDate_EditValueChanged(sender As Object, e As EventArgs) Handles dePlacementDate.EditValueChanged
         If (cmbFundCode.Text <> "" And dePlacementDate.Text <> "") Then
             FillGridviewRE()
-            btnUpdate.Enabled = True
+            btnUpdate.Enabled = gcRecord.Enabled
         Else
             btnUpdate.Enabled = False
         End If
@@ -181,6 +181,8 @@ Public Class FormRPReverseRepoFreezeEdit
                 gvRecord.Columns.ColumnByFieldName("Threshold").DisplayFormat.FormatString = "N2"
                 gvRecord.Columns.ColumnByFieldName("Threshold").Visible = False
             Else
+                gcRecord.DataSource = Nothing
+                v_qFacilityID = ""
                 gcRecord.Enabled = False
                 btnUpdate.Enabled = False
             End If
@@ -351,6 +353,7 @@ Public Class FormRPReverseRepoFreezeEdit
                                                      "Yes - Sell -> buy back to change Investment Type" & vbCrLf &
                                                      "No - freeze/unfreeze without change Investment Type" & vbCrLf &
                                                      "Cancel - Exit", MYLanguage.Hdr_SaveConfirmation, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            Try
             If dd = DialogResult.Yes Then
                 ShowWaitForm(True)
                 ' Yes passes True, which books a sell and buy-back to change the investment type.
@@ -368,6 +371,10 @@ Public Class FormRPReverseRepoFreezeEdit
                 ShowWaitForm(False)
                 DevExpress.XtraEditors.XtraMessageBox.Show("Freeze Control Event Done.", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            Catch ex As Exception
+                ShowWaitForm(False)
+                If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+            End Try
         End If
     End Sub
 
