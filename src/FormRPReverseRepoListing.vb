@@ -141,9 +141,9 @@ Public Class FormRPReverseRepoListing
     Private Sub cmbFundCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbFundCode.EditValueChanged
         If rgRROD.Text <> "" And cmbFundCode.Text <> "" And dePlacementDate.Text <> "" Then
             FillGridview()
-            btnEdit.Enabled = True
-            btnReverse.Enabled = True
-            btnTopUp.Enabled = True
+            btnEdit.Enabled = gcRecord.Enabled
+            btnReverse.Enabled = gcRecord.Enabled
+            btnTopUp.Enabled = gcRecord.Enabled
         Else
             btnEdit.Enabled = False
             btnReverse.Enabled = False
@@ -154,9 +154,9 @@ Public Class FormRPReverseRepoListing
     Private Sub rgRROD_EditValueChanged(sender As Object, e As EventArgs) Handles rgRROD.EditValueChanged
         If rgRROD.Text <> "" And cmbFundCode.Text <> "" And dePlacementDate.Text <> "" Then
             FillGridview()
-            btnEdit.Enabled = True
-            btnReverse.Enabled = True
-            btnTopUp.Enabled = True
+            btnEdit.Enabled = gcRecord.Enabled
+            btnReverse.Enabled = gcRecord.Enabled
+            btnTopUp.Enabled = gcRecord.Enabled
         Else
             btnEdit.Enabled = False
             btnReverse.Enabled = False
@@ -167,9 +167,9 @@ Public Class FormRPReverseRepoListing
     Private Sub dePlacementDate_EditValueChanged(sender As Object, e As EventArgs) Handles dePlacementDate.EditValueChanged
         If rgRROD.Text <> "" And cmbFundCode.Text <> "" And dePlacementDate.Text <> "" Then
             FillGridview()
-            btnEdit.Enabled = True
-            btnReverse.Enabled = True
-            btnTopUp.Enabled = True
+            btnEdit.Enabled = gcRecord.Enabled
+            btnReverse.Enabled = gcRecord.Enabled
+            btnTopUp.Enabled = gcRecord.Enabled
         Else
             btnEdit.Enabled = False
             btnReverse.Enabled = False
@@ -248,8 +248,10 @@ Public Class FormRPReverseRepoListing
                 Me.gvRecord.Columns("Threshold").Visible = False
             Else
                 gcRecord.Enabled = False
+                gcRecord.DataSource = Nothing
                 btnEdit.Enabled = False
                 btnReverse.Enabled = False
+                btnTopUp.Enabled = False
                 MessageBox.Show(String.Format("There are no any records with {0} - {1} - {2}", rgRROD.Text, strFundCode, dePlacementDate.Text))
             End If
             ' This runs after the column setup so the widths fit the final captions and formats.
@@ -404,6 +406,7 @@ Public Class FormRPReverseRepoListing
         ' The wait cursor covers the modal history dialog and is restored once that dialog closes.
         Me.Cursor = Cursors.WaitCursor
         FormListMargin.ShowDialog()
+        FormListMargin.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
