@@ -177,6 +177,7 @@ Public Class FormRPReverseRepoThreshold
                 Else
                     ' With no rows the grid is disabled, so nothing can be selected or saved.
                     Me.gcRecord.Enabled = False
+                    Me.gcRecord.DataSource = Nothing
                     MessageBox.Show(String.Format("There are no any records with {0} - {1} - {2}", Me.rgRROD.Text, sFundCode, Me.dePlacementDate.Text))
                 End If
                 ' Runs whether or not rows came back.
