@@ -12,6 +12,7 @@ Public Class FormRProValuation
     Public WriteOnly Property Code As String
         Set(ByVal v_sStockCode As String)
             m_sStockCode = v_sStockCode
+            LbTitle.Text = MYLanguage.Hdr_PropertyValuation + ": " + m_sStockCode
         End Set
     End Property
     ''' <summary>
