@@ -130,7 +130,7 @@ Public Class FormRRAutoParam
             arLabel(iIdx).Left = 30
 
             Dim iWidth, iTop As Integer
-            If arParamObj(iIdx) Is GetType(FendarenControls.FendarenLookUpEdit) Then
+            If TypeOf arParamObj(iIdx) Is FendarenControls.FendarenLookUpEdit Then
                 iWidth = 133
                 iTop = 30
                 If pParam.Controls.Count > 0 Then
@@ -453,7 +453,7 @@ Public Class FormRRAutoParam
                         ' the checked value and N the unchecked value.
                         CType(arParamObj(iIdx), DevExpress.XtraEditors.CheckEdit).Properties.ValueChecked = arrParaList(0).ToString
                         CType(arParamObj(iIdx), DevExpress.XtraEditors.CheckEdit).Properties.ValueUnchecked = arrParaList(1).ToString
-                        arParamObj(iIdx).SelectedIndex = 0
+                        CType(arParamObj(iIdx), DevExpress.XtraEditors.CheckEdit).Checked = False
 
                     Case "LOOKUPEDIT"
                         Dim comboControl As New FendarenControls.FendarenLookUpEdit
