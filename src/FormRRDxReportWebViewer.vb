@@ -19,6 +19,8 @@ Public Class FormRRDxReportWebViewer
                 token = JObject.Parse(intResponse).Item("access_token").ToString
             End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         tokenWithAuthorization = "authorization: Bearer " + token
