@@ -82,7 +82,7 @@ Public Class FormRRExportAll
             Select Case saveMethod
                 Case "Local"
                     ' Show the folder browser dialog
-                    Dim folderBrowserDialog As New FolderBrowserDialog()
+                    Using folderBrowserDialog As New FolderBrowserDialog()
                     ' Cancelling skips the export, but the form still closes below.
                     If folderBrowserDialog.ShowDialog() = DialogResult.OK Then
                         ' User selected a folder
@@ -93,6 +93,7 @@ Public Class FormRRExportAll
                         ShowWaitForm(False)
                         MessageBox.Show(exportedCount.ToString() & " report(s) exported to local folder: " & exportPath, "Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
+                    End Using
                 ' An empty path makes the service write to the server's shared folder.
                 Case "ShareFolder"
                     ' Save to Share Folder logic
