@@ -149,24 +149,27 @@ Public Class FormRRReportCollate
                 sReportPath = DT_Report(iRpt)("RptPath")
                 frmPreview.arrObj = frmGetParam.GetParamObj
                 frmPreview.ConfigureCrystalReports(Nothing, False, sReportPath, False)
-                clsRptExport.ObjRpt = frmPreview.reportDocument
-                ' The export type comes from the first mail-list row and applies to every report
-                ' in the group.
-                sExcelPath = DT_Mail(0)("sType")
-                clsRptExport.Export(v_sPath, Trim(sExcelPath.ToUpper), sCode, Nothing)
-                ' arAtt holds the location the exporter reports, while arRptLoc holds the path
-                ' built here; password protection and the final delete use the built path.
-                arAtt(iRpt) = clsRptExport.sRptLocation
-                If Trim(sExcelPath.ToUpper) = "PDF" Then
-                    If v_sButton = "Preview" Then Process.Start(v_sPath & "\" & sCode & ".pdf")
-                    arRptLoc.Add(v_sPath & "\" & sCode & ".pdf")
-                ElseIf Trim(sExcelPath.ToUpper) = "EXCEL" Then
-                    If v_sButton = "Preview" Then Process.Start(v_sPath & "\" & sCode & ".xls")
-                    arRptLoc.Add(v_sPath & "\" & sCode & ".xls")
-                End If
-                ' Each report document is closed and disposed before the next report is loaded.
-                frmPreview.reportDocument.Close()
-                frmPreview.reportDocument.Dispose()
+                Try
+                    clsRptExport.ObjRpt = frmPreview.reportDocument
+                    ' The export type comes from the first mail-list row and applies to every report
+                    ' in the group.
+                    sExcelPath = DT_Mail(0)("sType")
+                    clsRptExport.Export(v_sPath, Trim(sExcelPath.ToUpper), sCode, Nothing)
+                    ' arAtt holds the location the exporter reports, while arRptLoc holds the path
+                    ' built here; password protection and the final delete use the built path.
+                    arAtt(iRpt) = clsRptExport.sRptLocation
+                    If Trim(sExcelPath.ToUpper) = "PDF" Then
+                        If v_sButton = "Preview" Then Process.Start(v_sPath & "\" & sCode & ".pdf")
+                        arRptLoc.Add(v_sPath & "\" & sCode & ".pdf")
+                    ElseIf Trim(sExcelPath.ToUpper) = "EXCEL" Then
+                        If v_sButton = "Preview" Then Process.Start(v_sPath & "\" & sCode & ".xls")
+                        arRptLoc.Add(v_sPath & "\" & sCode & ".xls")
+                    End If
+                Finally
+                    ' Each report document is closed and disposed before the next report is loaded.
+                    frmPreview.reportDocument.Close()
+                    frmPreview.reportDocument.Dispose()
+                End Try
                 ' Counts finished reports; the Catch resets it to 0 even if some files were
                 ' written, so no success message appears.
                 iExport = iRpt + 1
@@ -261,7 +264,7 @@ Public Class FormRRReportCollate
     End Sub
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles BtnPreview.Click, BtnSend.Click, BtnExport.Click
         Try
-            FolderDialog.ShowDialog()
+            If FolderDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim sPath As String = FolderDialog.SelectedPath
             ' A cancelled dialog with no path runs nothing.
             If sPath = "" Then Exit Sub
