@@ -60,11 +60,10 @@ Public Class FormRRRptDependencyCheck
             CType(dt, RS_RadarReport.dsSDFGeneral.aaAAARptDataDependencyListDataTable).AddaaAAARptDataDependencyListRow(qRptName, sp_Name)
 
             If sender Is btnSave Then
-                ' Save and delete are started asynchronously and not awaited; the READ below and
-                ' the success message follow without waiting for them.
-                FendarenServices.RadarReportService.ReportTrackAsync("EDIT", dt)
+                ' Save and delete complete before the READ below and the success message.
+                FendarenServices.RadarReportService.ReportTrack("EDIT", dt)
             ElseIf sender Is btnDelete Then
-                FendarenServices.RadarReportService.ReportTrackAsync("DELETE", dt)
+                FendarenServices.RadarReportService.ReportTrack("DELETE", dt)
             End If
 
             dt = New FendarenServiceRef.RS_RadarReport.dsSDFGeneral.aaAAARptDataDependencyListDataTable()
@@ -111,8 +110,10 @@ Public Class FormRRRptDependencyCheck
 
     Private Sub grd_DoubleClick(sender As Object, e As EventArgs) Handles grd.DoubleClick
         Dim pos As Integer = Me.grdV.FocusedRowHandle
-        Dim qRptName = Me.grd.DataSource(pos)("qRptName").ToString
-        Dim sp_Name = Me.grd.DataSource(pos)("sp_Name").ToString
+        Dim row As DataRow = Me.grdV.GetDataRow(pos)
+        If row Is Nothing Then Exit Sub
+        Dim qRptName = row("qRptName").ToString
+        Dim sp_Name = row("sp_Name").ToString
 
         ' The object is set before the report so that, if each set raises EditValueChanged, the
         ' last read carries both names from the clicked row.
