@@ -71,8 +71,8 @@ Public Class FormRRURWizard
     End Sub
     Private bEnterPress As Boolean = False
     ''' <summary>
-    ''' A Next that follows a key routed through ProcessCmdKey is swallowed. Any key sets the flag,
-    ''' not only Enter, and only this handler clears it.
+    ''' A Next that follows an Enter key routed through ProcessCmdKey is swallowed. Only Enter sets
+    ''' the flag; any other key or this handler clears it.
     ''' </summary>
     Private Sub WizUR_NextClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraWizard.WizardCommandButtonClickEventArgs) Handles WizUR.NextClick
         If bEnterPress Then
@@ -81,7 +81,7 @@ Public Class FormRRURWizard
         bEnterPress = False
     End Sub
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-        bEnterPress = True
+        bEnterPress = (keyData = Keys.Enter)
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Public Sub New()
