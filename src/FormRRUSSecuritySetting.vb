@@ -127,6 +127,10 @@ Public Class FormRRUSSecuritySetting
 
     End Sub
 
+    Private Sub ReleaseServiceHandler(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        RemoveHandler FendarenServices.RadarReportService.UserReportSecurityAssignCompleted, AddressOf AsyncCompleted
+    End Sub
+
     Private Sub ApplyUIText()
         ' Label
         Me.LabelControl1.Text = MYLanguage.Lbl_ReportName
