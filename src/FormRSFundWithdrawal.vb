@@ -87,8 +87,8 @@ Public Class FormRSFundWithdrawal
         Try
             ' With no fund code the click does nothing and shows no message.
             If CmbFundCode.Text.Length > 0 Then
-                Dim bProceed As Boolean = True
-                If FendarenServiceRef.FendarenServices.RadarStockService.CheckExistWithdrawalOrder(CmbFundCode.Text) Then
+                Dim bProceed As Boolean = RgWithdrawal.SelectedIndex <> 1 OrElse Array.Exists(GvHolding.GetSelectedRows(), Function(h) h > -1)
+                If bProceed AndAlso FendarenServiceRef.FendarenServices.RadarStockService.CheckExistWithdrawalOrder(CmbFundCode.Text) Then
                     Dim nRes As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(
                     "Withdrawal Orders for Fund: " & CmbFundCode.Text & " has been generated, do you want to overwrite it?" & vbCrLf &
                     "This will reset all allocation details.", "Record Exist Detected", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -144,6 +144,7 @@ Public Class FormRSFundWithdrawal
             ' An empty fund code afterwards means nothing was chosen, and the form is left as it
             ' was.
             fwList.GetResult(m_sFundCode, m_sType, m_dAmount)
+            fwList.Dispose()
 
             If m_sFundCode.Length > 0 Then
                 Me.CmbFundCode.SetMyValue(m_sFundCode)
