@@ -60,6 +60,9 @@ Public Class FormRSFundWithdrawalList
                         bowClose = True
                         ' Declining returns before Close, so the dialog stays open for another
                         ' pick.
+                        sResultFundCode = ""
+                        sResultType = ""
+                        dResultAmount = 0
                         Return
                     Else
                         bowClose = True
