@@ -134,8 +134,8 @@ Public Class FormRSPoolAllocationManual
                         Dim m_Worksheet As Worksheet
                         m_Worksheet = SSOrder.ActiveWorksheet
                         ' Rows 1 to 3 and the row-4 template are kept; everything from row 5 down
-                        ' is wiped. When the listing is empty this block is skipped, so the
-                        ' previous rows stay on the sheet while the trade count shows 0.
+                        ' is wiped. When the listing is empty the template is reloaded instead,
+                        ' so no previous rows stay on the sheet.
                         m_Worksheet("A5:L50000").Clear()
                         Dim iLine As Integer = 4 + dsPoolFund.Rows.Count
                         ' Row 4's formatting and formulas are copied down first so each imported
@@ -143,6 +143,8 @@ Public Class FormRSPoolAllocationManual
                         ' and the import fills those same rows from zero-based row 3, column A.
                         m_Worksheet("A4:L" & CStr(iLine - 1)).CopyFrom(m_Worksheet("A4:L4"), PasteSpecial.All)
                         m_Worksheet.Import(dsPoolFund, False, 3, 0)
+                    Else
+                        Me.SSOrder.LoadDocument(CStr(FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath")) & "PoolAllocationTemplate.xlsx", DocumentFormat.Xlsx)
                     End If
 
                     Me.TxtTotalTradeCount.Text = FormatNumber(dsPoolFund.Rows.Count.ToString(), 0, TriState.False, , TriState.True)
@@ -163,6 +165,8 @@ Public Class FormRSPoolAllocationManual
                         Dim iLine As Integer = 4 + dsPoolFund_Sell.Rows.Count
                         m_Worksheet("A4:L" & CStr(iLine - 1)).CopyFrom(m_Worksheet("A4:L4"), PasteSpecial.All)
                         m_Worksheet.Import(dsPoolFund_Sell, False, 3, 0)
+                    Else
+                        Me.SSOrder.LoadDocument(CStr(FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath")) & "PoolAllocationTemplate.xlsx", DocumentFormat.Xlsx)
                     End If
 
                     Me.TxtTotalTradeCount.Text = FormatNumber(dsPoolFund_Sell.Rows.Count.ToString(), 0, TriState.False, , TriState.True)
