@@ -52,6 +52,7 @@ Public Class FormRSPoolOrder
                 End If
             End If
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             ' The policy decides whether the exception goes up. A bare Throw keeps the original
             ' stack trace.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
