@@ -270,18 +270,22 @@ Public Class FormRSPoolOrderAdhoc
                 ' Clearing first means a failed fetch leaves an empty table rather than the
                 ' previous funds.
                 DTFundListWithCash.Rows.Clear()
-                ' ShowForm fails if a splash form is already shown, and one can stay open when an
-                ' earlier fetch threw before its CloseForm.
+                ' ShowForm fails if a splash form is already shown.
                 SplashScreenManager.CloseForm(False)
                 SplashScreenManager.ShowForm(Me, GetType(FormProcessing), False, False, False)
-                DTFundListWithCash = FendarenServices.RadarStockService.GenFundListWithCashAvailable(ChkCmbStrategy.Text, CmbSec.Text)
-                SplashScreenManager.CloseForm(False)
+                Try
+                    DTFundListWithCash = FendarenServices.RadarStockService.GenFundListWithCashAvailable(ChkCmbStrategy.Text, CmbSec.Text)
+                Finally
+                    SplashScreenManager.CloseForm(False)
+                End Try
 
-                ' An empty result leaves the previous cash figure on screen.
+                ' An empty result shows zero cash.
                 If DTFundListWithCash.Rows.Count > 0 Then
                     ' Two decimals, no leading zero, grouped digits. Example: 1234567.891 shows as
                     ' "1,234,567.89" and 0.5 as ".50".
                     TxtCashAvailable.Text = FormatNumber(DTFundListWithCash.Compute("SUM(CashAvailable)", ""), 2, TriState.False, TriState.UseDefault, TriState.True)
+                Else
+                    TxtCashAvailable.Text = FormatNumber(0, 2, TriState.False, TriState.UseDefault, TriState.True)
                 End If
             End If
         Catch ex As Exception
@@ -383,6 +387,9 @@ Public Class FormRSPoolOrderAdhoc
 
                 ' The last price is filled only after the cash load has run.
                 TxtLastPrice.Text = FormatNumber(FendarenServices.SDFRateRefService.GetClosePrice(CmbSec.Text), 2, TriState.False, TriState.UseDefault, TriState.True)
+                If TxtQuantity.Text.Length > 0 Then
+                    TxtQuantity_EditValueChanged(TxtQuantity, EventArgs.Empty)
+                End If
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -437,6 +444,8 @@ Public Class FormRSPoolOrderAdhoc
         Try
             If CmbTranType.SelectedIndex = 1 Then
                 LoadHolding()
+            Else
+                LoadSingleFundCashAvailable()
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
