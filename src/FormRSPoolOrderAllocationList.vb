@@ -61,6 +61,7 @@ Public Class FormRSPoolOrderAllocationList
             GvTranList.BestFitColumns()
             ' This runs after binding, so every returned row starts out selected.
             GvTranList.SelectAll()
+            GvTranList.UpdateTotalSummary()
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -90,6 +91,14 @@ Public Class FormRSPoolOrderAllocationList
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
+    End Sub
+
+    Private Sub GvTranList_SelectionChanged(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs) Handles GvTranList.SelectionChanged
+        Try
+            GvTranList.UpdateTotalSummary()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
     End Sub
 
     Private Sub BtnAllocate_Click(sender As Object, e As EventArgs) Handles BtnAllocate.Click
