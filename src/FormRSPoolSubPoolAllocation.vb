@@ -138,12 +138,15 @@ Public Class FormRSPoolSubPoolAllocation
                         dHolding As Double = atempTable(index)("CashAvailable")
 
                     ' Only positive allocations are checked against the row's holding or cash. An
-                    ' allocation equal to the limit is accepted.
-                    If dAllocation > 0 AndAlso dAllocation > dHolding Then
-                        XtraMessageBox.Show("Allocation cannot be greater than Holding / Cash Available.",
+                    ' allocation equal to the limit is accepted. A negative allocation is refused, as
+                    ' it would offset units allocated over the total on another row.
+                    If dAllocation < 0 OrElse (dAllocation > 0 AndAlso dAllocation > dHolding) Then
+                        XtraMessageBox.Show(If(dAllocation < 0, "Allocation cannot be negative.", "Allocation cannot be greater than Holding / Cash Available."),
                                             "Allocation Error",
                                             MessageBoxButtons.OK,
                                             MessageBoxIcon.Error)
+                        Result_sSubPoolList = ""
+                        Result_sAllocation = ""
                         Exit Sub
                     End If
 
