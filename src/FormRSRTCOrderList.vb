@@ -53,9 +53,10 @@ Public Class FormRSRTCOrderList
 
     Private Sub BtnStockDetail_Click(sender As Object, e As EventArgs) Handles BtnStockDetail.Click
         Try
-            Dim oForm As New FormStockDetails
-            oForm.Set_Stock(m_sStockCode)
-            oForm.ShowDialog()
+            Using oForm As New FormStockDetails
+                oForm.Set_Stock(m_sStockCode)
+                oForm.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
