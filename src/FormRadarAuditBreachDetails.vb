@@ -14,6 +14,7 @@ Public Class FormRadarAuditBreachDetails
     ''' updates only the breach record.
     ''' </summary>
     Dim m_strBreachID, m_strProductType As String
+    Dim m_blnDecisionSaved As Boolean
     Sub SetBreachID(ByVal v_strBreachID As String)
         Try
             m_strBreachID = v_strBreachID
@@ -70,10 +71,12 @@ Public Class FormRadarAuditBreachDetails
             If (dvpBreach.Validate) Then
                 If MessageBox.Show(MYLanguage.Str_ConfirmRejectThisBreachRequest, MYLanguage.Str_Confirm, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     ' UpdateApproval handles its own exceptions, so this message and Close run
-                    ' whenever the policy does not rethrow.
+                    ' whenever the policy does not rethrow, unless UpdateApproval left without saving.
                     UpdateApproval("No")
-                    MessageBox.Show(MYLanguage.Str_BreachRequestRejected, MYLanguage.Str_Rejected, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.Close()
+                    If m_blnDecisionSaved Then
+                        MessageBox.Show(MYLanguage.Str_BreachRequestRejected, MYLanguage.Str_Rejected, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Me.Close()
+                    End If
                 End If
             End If
         Catch ex As Exception
@@ -88,8 +91,10 @@ Public Class FormRadarAuditBreachDetails
             If (dvpBreach.Validate) Then
                 If MessageBox.Show(MYLanguage.Str_ConfirmApproveThisBreachRequest, MYLanguage.Str_Confirm, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     UpdateApproval("Yes")
-                    MessageBox.Show(MYLanguage.Str_BreachRequestApproved, MYLanguage.Str_Approved, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.Close()
+                    If m_blnDecisionSaved Then
+                        MessageBox.Show(MYLanguage.Str_BreachRequestApproved, MYLanguage.Str_Approved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Me.Close()
+                    End If
                 End If
             End If
         Catch ex As Exception
@@ -141,6 +146,7 @@ Public Class FormRadarAuditBreachDetails
             strTradeBlockUpload = ""
             strKeyInUserID = ""
             strKeyInUserEmail = ""
+            m_blnDecisionSaved = True
 
             Dim dtBreachApr As New RS_LimitEngine.DsProRskMo._FoAAABreachAprTrnDataTable
             Dim dtProdBreach As New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
@@ -171,7 +177,7 @@ Public Class FormRadarAuditBreachDetails
             End If
 
             ' DAL breaches change the fund's transaction limit instead of linked orders, and this
-            ' branch writes only on approval.
+            ' branch changes the limit only on approval.
             If dtBreachApr(0).BreachType = "DAL" Then
                 If strApprovalFlag = "A" Then
                     Dim dtLimitTransTotal As New DsSDFCompliance._Limit_TransactionLimitSdfDataTable
@@ -183,9 +189,8 @@ Public Class FormRadarAuditBreachDetails
                         dtLimitTransTotal(0).AdditionalLimit = CDbl(dtBreachApr(0).FaceValue)
                     End If
                     FendarenServices.SDFComplianceService.Update_Limit_TransactionLimit(dtLimitTransTotal)
-
-                    FendarenServices.LimitEngineService.UpdateBreachAprTrn(dtBreachApr)
                 End If
+                FendarenServices.LimitEngineService.UpdateBreachAprTrn(dtBreachApr)
             Else
                 ' For EQT, an approved ORD breach sets orders to A and an approved ALO breach sets
                 ' them to F. Rejection sets C. Any other breach type leaves the table empty, so no
@@ -221,6 +226,7 @@ Public Class FormRadarAuditBreachDetails
                     dtProdBondBreach = FendarenServices.RadarBondService.GetFoBndTranByBreachID(m_strBreachID)
                     If dtProdBondBreach.Rows.Count < 1 Then
                         MsgBox("No record found, please inform administrator", MsgBoxStyle.OkOnly, "Error")
+                        m_blnDecisionSaved = False
                         Exit Sub
                     End If
                     ' The bond's current Uploaded code picks the new one by its first letter: AB
@@ -252,6 +258,7 @@ Public Class FormRadarAuditBreachDetails
                         ' Cancelling leaves this method before any write, so neither the bond nor
                         ' the breach record changes.
                         If MsgBox(MYLanguage.Str_BackOfficeTransactionDetected, MsgBoxStyle.OkCancel, MYLanguage.Str_BackOfficeTransaction) = MsgBoxResult.Cancel Then
+                            m_blnDecisionSaved = False
                             Exit Sub
                         End If
                     End If
