@@ -306,10 +306,10 @@ Public Class FormRadarStockBrokers
                 Else
                     DTFavBroker(0).U_ID = SecurityManager.CurrentUser.U_ID
                     DTFavBroker(0).Broker1 = CmbBroker1.EditValue.ToString
-                    DTFavBroker(0).Broker2 = CmbBroker2.EditValue.ToString
-                    DTFavBroker(0).Broker3 = CmbBroker3.EditValue.ToString
-                    DTFavBroker(0).Broker4 = CmbBroker4.EditValue.ToString
-                    DTFavBroker(0).Broker5 = CmbBroker5.EditValue.ToString
+                    DTFavBroker(0).Broker2 = Convert.ToString(CmbBroker2.EditValue)
+                    DTFavBroker(0).Broker3 = Convert.ToString(CmbBroker3.EditValue)
+                    DTFavBroker(0).Broker4 = Convert.ToString(CmbBroker4.EditValue)
+                    DTFavBroker(0).Broker5 = Convert.ToString(CmbBroker5.EditValue)
                 End If
                 FendarenServices.SDFEquityService.UpdateFavBroker(DTFavBroker)
 
