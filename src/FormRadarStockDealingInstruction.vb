@@ -255,6 +255,8 @@ Public Class FormRadarStockDealingInstruction
             Dim myForm As New Form
             myForm.Controls.Add(myReportView)
             myForm.WindowState = FormWindowState.Maximized
+            myForm.Tag = myReportDocument
+            AddHandler myForm.FormClosed, AddressOf ReportForm_FormClosed
             myForm.Show()
         ElseIf Purpose = "Send" Then
 
@@ -268,6 +270,9 @@ Public Class FormRadarStockDealingInstruction
                 .ExportFormatOptions = myPdfRtfWordFormatOptions
             End With
             myReportDocument.Export()
+            myReportDocument.Close()
+            myReportDocument.Dispose()
+            myReportView.Dispose()
 
             Dim myOutlook As Outlook.Application
             Dim myMailItem As Outlook.MailItem
@@ -300,5 +305,11 @@ Public Class FormRadarStockDealingInstruction
         End If
 
 
+    End Sub
+
+    Private Sub ReportForm_FormClosed(sender As Object, e As FormClosedEventArgs)
+        Dim myReportDocument As ReportDocument = CType(sender, Form).Tag
+        myReportDocument.Close()
+        myReportDocument.Dispose()
     End Sub
 End Class
