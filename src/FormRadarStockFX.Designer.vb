@@ -128,7 +128,7 @@ Partial Class FormRadarStockFX
         Me.TxtCommNetProceed.Enabled = False
         Me.TxtCommNetProceed.Location = New System.Drawing.Point(172, 102)
         Me.TxtCommNetProceed.Name = "TxtCommNetProceed"
-        Me.TxtCommNetProceed.Properties.DisplayFormat.FormatString = "{n:0}"
+        Me.TxtCommNetProceed.Properties.DisplayFormat.FormatString = "{0:n}"
         Me.TxtCommNetProceed.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.TxtCommNetProceed.Size = New System.Drawing.Size(150, 20)
         Me.TxtCommNetProceed.TabIndex = 1
