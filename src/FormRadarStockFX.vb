@@ -134,9 +134,9 @@ Public Class FormRadarStockFX
             End If
         End Try
     End Sub
-    Private Sub TxtFXNetProceed_EditValueChanged(sender As Object, e As EventArgs) Handles TxtFXNetProceed.EditValueChanged
+    Private Sub TxtFXNetProceed_EditValueChanged(sender As Object, e As EventArgs) Handles TxtFXNetProceed.Validated
         Try
-            TxtFXNetProceed.Text = FormatNumber(TxtFXNetProceed.Text, 2, TriState.False, TriState.UseDefault, TriState.True)
+            If IsNumeric(TxtFXNetProceed.Text) Then TxtFXNetProceed.Text = FormatNumber(TxtFXNetProceed.Text, 2, TriState.False, TriState.UseDefault, TriState.True)
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
