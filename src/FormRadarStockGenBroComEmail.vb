@@ -92,7 +92,7 @@ Public Class FormRadarStockGenBroComEmail
         ' An empty value name reads the key's default value; "None" comes back when that value is
         ' absent.
         Dim dssInstalledProgs As Object = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Clients\Mail", "", "None")
-        Dim strProgName As String = dssInstalledProgs.ToString
+        Dim strProgName As String = If(dssInstalledProgs Is Nothing, "None", dssInstalledProgs.ToString)
         If (strProgName = "None") Then
             XtraMessageBox.Show("No default email client detected, unable to generate confirmation email", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
