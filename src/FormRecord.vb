@@ -228,9 +228,9 @@ Public Class FormRecord
                                         Case 1, 2, 5, 7
                                             _newcontrol.Text = _data.Tables(0).Rows(0)(DTFields(i).AWF_FieldName).ToString
                                         Case 3
-                                            CType(_newcontrol, CheckEdit).Checked = CBool(_data.Tables(0).Rows(0)(DTFields(i).AWF_FieldName))
+                                            If Not IsDBNull(_data.Tables(0).Rows(0)(DTFields(i).AWF_FieldName)) Then CType(_newcontrol, CheckEdit).Checked = CBool(_data.Tables(0).Rows(0)(DTFields(i).AWF_FieldName))
                                         Case 4
-                                            CType(_newcontrol, DateEdit).DateTime = CDate(_data.Tables(0).Rows(0)(DTFields(i).AWF_FieldName).ToString)
+                                            If Not IsDBNull(_data.Tables(0).Rows(0)(DTFields(i).AWF_FieldName)) Then CType(_newcontrol, DateEdit).DateTime = CDate(_data.Tables(0).Rows(0)(DTFields(i).AWF_FieldName).ToString)
                                         Case 6
                                             DontMsg = True
                                             LookUpPopup(_newcontrol, New EventArgs())
@@ -306,7 +306,7 @@ Public Class FormRecord
                                     Val = _controlv(0).Text
                                 End If
                             Case 4
-                                If Trim(CType(_controlv(0), DateEdit).DateTime.ToShortDateString) = "" Then
+                                If CType(_controlv(0), DateEdit).EditValue Is Nothing OrElse IsDBNull(CType(_controlv(0), DateEdit).EditValue) Then
                                     bComplete = False
                                     Exit For
                                 Else
@@ -353,7 +353,7 @@ Public Class FormRecord
             If KeyValue(0) <> "" Then
                 SQLAction = "Update " & DTWizard(0).AW_TableName & " SET "
                 For i = 0 To DTFields.Rows.Count - 1
-                    If Not DTWizard(0).AW_PrimaryKey.Contains(DTFields(i).AWF_FieldName) Then
+                    If Array.IndexOf(DTWizard(0).AW_PrimaryKey.Split(","), DTFields(i).AWF_FieldName) < 0 Then
                         _controlv = PnlContent.Controls.Find("Ctrl_" & DTFields(i).AWF_FieldName, True)
                         If _controlv.Count > 0 AndAlso _controlv(0).Enabled Then
                             Select Case DTFields(i).AWF_AWFT_ID
@@ -381,9 +381,12 @@ Public Class FormRecord
                     sqlcond &= keys(i) & "=" & GetStr(KeyValue(i), CInt(DTFields.DefaultView(0)("AWF_AWFT_ID")))
                 Next
                 SQLAction &= " where " & sqlcond
+                If _countField > 0 Then
+                    FendarenServices.CommonService.RunAction(SQLAction, Error_)
+                End If
                 DtpadSDF = New dsSDFGeneral.aaAAAGeneralStaticSdfDataTable
                 DtpadSDF = FendarenServices.SDFGeneralService.GetaaAAAGeneralStaticSdfbyqTable(DTWizard(0).AW_TableName)
-                If DtpadSDF.Rows.Count > 0 Then
+                If DtpadSDF.Rows.Count > 0 AndAlso Error_ = "" Then
                     For i = 0 To DTFields.Rows.Count - 1
                         _controlv = PnlContent.Controls.Find("Ctrl_" & DTFields(i).AWF_FieldName, True)
                         If _controlv.Count > 0 Then
@@ -446,8 +449,11 @@ Public Class FormRecord
             Else
                 SQLAction = "Insert Into " & DTWizard(0).AW_TableName & "("
                 For i = 0 To DTFields.Rows.Count - 1
-                    SQLAction &= DTFields(i).AWF_FieldName
-                    SQLAction &= ","
+                    _controlv = PnlContent.Controls.Find("Ctrl_" & DTFields(i).AWF_FieldName, True)
+                    If _controlv.Count > 0 AndAlso _controlv(0).Enabled Then
+                        SQLAction &= DTFields(i).AWF_FieldName
+                        SQLAction &= ","
+                    End If
                 Next
                 SQLAction &= "KeyInDate,KeyInBy) values ("
 
@@ -472,11 +478,14 @@ Public Class FormRecord
                 SQLAction &= "'"
                 SQLAction &= DbDate(Date.Now)
                 SQLAction &= "','" & Replace(UserID, "'", "''") & "')"
+                If _countField > 0 Then
+                    FendarenServices.CommonService.RunAction(SQLAction, Error_)
+                End If
 
                 'Insert Audit Trail
                 DtpadSDF = New dsSDFGeneral.aaAAAGeneralStaticSdfDataTable
                 DtpadSDF = FendarenServices.SDFGeneralService.GetaaAAAGeneralStaticSdfbyqTable(DTWizard(0).AW_TableName)
-                If DtpadSDF.Rows.Count > 0 Then
+                If DtpadSDF.Rows.Count > 0 AndAlso Error_ = "" Then
                     For i = 0 To DTFields.Rows.Count - 1
                         _controlv = PnlContent.Controls.Find("Ctrl_" & DTFields(i).AWF_FieldName, True)
                         If _controlv.Count > 0 Then
@@ -526,9 +535,6 @@ Public Class FormRecord
                         End If
                     Next
                 End If
-            End If
-            If _countField > 0 Then
-                FendarenServices.CommonService.RunAction(SQLAction, Error_)
             End If
             If Error_ = "" Then
                 Me.Close()
