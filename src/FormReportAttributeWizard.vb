@@ -376,7 +376,7 @@ Public Class FormReportAttributeWizard
 
                             gcStockListSelected.Focus()
                             GridViewStockSelected.FocusedRowHandle = 0
-                            GridViewStockSelected.FocusedRowHandle = DTListSelected.Rows.Count - 1
+                            GridViewStockSelected.FocusedRowHandle = GridViewStockSelected.RowCount - 1
 
                             Exit Sub
                         End If
@@ -466,7 +466,7 @@ Public Class FormReportAttributeWizard
 
                             gcFundListSelected.Focus()
                             GridViewFundSelected.FocusedRowHandle = 0
-                            GridViewFundSelected.FocusedRowHandle = DTListSelected.Rows.Count - 1
+                            GridViewFundSelected.FocusedRowHandle = GridViewFundSelected.RowCount - 1
 
                             Exit Sub
                         End If
