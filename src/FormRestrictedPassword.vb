@@ -40,10 +40,12 @@ Public Class FormRestrictedPassword
             End If
         Catch exFault As FaultException
             ' A fault whose message contains "PRIMARY" is read as the password already being
-            ' listed. Any other fault leaves the text box and the list unchanged.
+            ' listed. Any other fault is reported and leaves the text box and the list unchanged.
             If exFault.Message.Contains("PRIMARY") = True Then
                 MessageBox.Show(MYLanguage.Str_PasswordListed, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 TxtPassword.Text = ""
+            Else
+                If ExceptionPolicy.HandleException(exFault, "PresentationPolicy") Then Throw
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
