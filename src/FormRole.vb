@@ -205,6 +205,7 @@ Public Class FormRole
                         Exit Sub
                     End If
 
+                    DTR.Clear()
                     Dim T As dsClSecurity._UserRoleRow = DTR.New_UserRoleRow
                     T.qRoleID = TxtRole.Text
                     T.Description = TxtDescription.Text
@@ -285,8 +286,9 @@ Public Class FormRole
                         SettingService.Update_UserRole(DTR)
                         SettingService.Update_User_RolePermission(DTP1)
                         FendarenServices.SecurityService.User_Role_ReportPermission_Update(dtReportPermission)
-                        MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Scope.Complete()
+                        Scope.Dispose()
+                        MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         Me.Close()
                     Catch ex As Exception
