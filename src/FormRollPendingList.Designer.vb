@@ -104,7 +104,7 @@ Partial Class FormRollPendingList
         'GvColTriggerDateTime
         '
         Me.GvColTriggerDateTime.Caption = "Trigger DateTime"
-        Me.GvColTriggerDateTime.DisplayFormat.FormatString = "dd-MMM-yyyy hh:mm:ss"
+        Me.GvColTriggerDateTime.DisplayFormat.FormatString = "dd-MMM-yyyy HH:mm:ss"
         Me.GvColTriggerDateTime.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GvColTriggerDateTime.FieldName = "KeyInDate"
         Me.GvColTriggerDateTime.Name = "GvColTriggerDateTime"
