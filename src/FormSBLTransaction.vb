@@ -150,7 +150,7 @@ Public Class FormSBLTransaction
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' The reversal, the deal and the roll share one scope. Complete is reached when no
-        ' exception occurs, including when the user declines to save.
+        ' exception occurs and the deal is not rejected, including when the user declines to save.
         Dim transScope As New Transactions.TransactionScope
         Using transScope
             Try
@@ -203,7 +203,8 @@ Public Class FormSBLTransaction
                             MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Me.Close()
                         Else
-                            MessageBox.Show(sMsg, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show(MYLanguage.Str_SavingFailed, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Exit Try
                         End If
 
                     End If
