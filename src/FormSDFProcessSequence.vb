@@ -46,6 +46,7 @@ Public Class FormSDFProcessSequence
         cmbProcessTypeID.EditValue = ""
         gcScriptList.DataSource = Nothing
         gcScriptListSelected.DataSource = Nothing
+        iSeq = 0
         bEnable = False
         EnableEdit(False)
 
@@ -89,6 +90,7 @@ Public Class FormSDFProcessSequence
         gcScriptList.DataSource = Nothing
         gcScriptListSelected.DataSource = Nothing
 
+        iSeq = 0
         DTS = FendarenServices.RadarUTFService.GetProcessSequecebyRootScript(cmbProcessTypeID.EditValue)
         If DTS.Rows.Count > 0 Then
             gcScriptListSelected.DataSource = DTS
@@ -143,7 +145,7 @@ Public Class FormSDFProcessSequence
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
-            DTS = gcScriptListSelected.DataSource
+            If gcScriptListSelected.DataSource IsNot Nothing Then DTS = gcScriptListSelected.DataSource
 
             ' Row states are cleared before the call, so the service receives every row as
             ' Unchanged.
