@@ -212,7 +212,7 @@ Public Class FormSODEODAdHocSdf
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
             If dvpSODEOD.Validate = True Then
-                DTS = gcScriptListSelected.DataSource
+                If gcScriptListSelected.DataSource IsNot Nothing Then DTS = gcScriptListSelected.DataSource
                 DTS.AcceptChanges()
 
                 If FendarenServiceRef.FendarenServices.SDFSODEODService.SaveSODEODAdHocSdf(DTS, cmbProcessTypeID.EditValue) = True Then
