@@ -21,8 +21,9 @@ Public Class FormSPPIECLScreen
 
     Private Sub BtnPathSetting_Click(sender As Object, e As EventArgs) Handles BtnPathSetting.Click
         Try
-            Dim FF As New FormSPPIECLSetting
-            FF.ShowDialog()
+            Using FF As New FormSPPIECLSetting
+                FF.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -43,8 +44,9 @@ Public Class FormSPPIECLScreen
     Private Sub BtnSPPIPassFailReport_Click(sender As Object, e As EventArgs) Handles BtnSPPIPassFailReport.Click
         Try
             ' The time part is dropped so the report gets the business date alone.
-            Dim FF As New FormSPPIPassFailReport(DtBizDate.DateTime.Date)
-            FF.ShowDialog()
+            Using FF As New FormSPPIPassFailReport(DtBizDate.DateTime.Date)
+                FF.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -74,8 +76,9 @@ Public Class FormSPPIECLScreen
 
     Private Sub BtnECLReport_Click(sender As Object, e As EventArgs) Handles BtnECLReport.Click
         Try
-            Dim FF As New FormSPPIECLDiminutionReport(DtBizDate.DateTime.Date)
-            FF.ShowDialog()
+            Using FF As New FormSPPIECLDiminutionReport(DtBizDate.DateTime.Date)
+                FF.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -83,8 +86,9 @@ Public Class FormSPPIECLScreen
 
     Private Sub BtnMapping_Click(sender As Object, e As EventArgs) Handles BtnMapping.Click
         Try
-            Dim FF As New FormCTMMapStockList
-            FF.ShowDialog()
+            Using FF As New FormCTMMapStockList
+                FF.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
