@@ -268,10 +268,11 @@ Public Class FormSPPIECLSetting
                 ctlControl.Name = "Ctrl" & dtSetting(iloop).S_Name
                 xtraTabPg.Controls.Add(ctlControl)
 
-                iExtraHeight = 2
-                ' Each row moves y down by 27 px; starting at 10, rows sit at 10, 37, 64 and so
-                ' on.
+                iExtraHeight = iExtraHeight + 2
+                ' Each row moves y down by 27 px plus any memo extra height; starting at 10, rows
+                ' sit at 10, 37, 64 and so on.
                 SetValue(xtraTabPg.Tag, 1, GetValue(xtraTabPg.Tag.ToString, 1) + 25 + iExtraHeight)
+                iExtraHeight = 0
 
                 ' The divider sits 2 px above the next row and adds 3 px to y.
                 If dtSetting(iloop).S_PutLineAfter = 1 Then
@@ -403,10 +404,12 @@ Public Class FormSPPIECLSetting
                         End If
                     End If
 
+                    scope.Complete()
                     SaveSetting = True
                 Catch ex As Exception
                     SaveSetting = False
                     scope.Dispose()
+                    Throw
                 End Try
             End Using
         Catch ex As Exception
