@@ -114,9 +114,10 @@ Public Class FormSPPIPassFailReport
 
     Private Sub BtnOverwrite_Click(sender As Object, e As EventArgs) Handles BtnOverwrite.Click
         Try
-            Dim Frm As New FormSPPIResultOverwrite
+            Using Frm As New FormSPPIResultOverwrite
 
-            Frm.ShowDialog()
+                Frm.ShowDialog()
+            End Using
 
             ' Reloads however the dialog closed, so any overridden results show at once.
             Call LoadGrid()
