@@ -5,6 +5,7 @@ Public Class FormSPPIResultOverwrite
     ''' This holds the rows of the last successful search, and Save writes them back.
     ''' </summary>
     Private DTSearch As New FendarenServiceRef.RS_RadarPortFolio.DsProBndBo.BoAAASPPIHstDataTable
+    Private DTSearchDate As Date
 
     Public Sub New()
 
@@ -108,7 +109,8 @@ Public Class FormSPPIResultOverwrite
             If DvpSearch.Validate = True Then
                 DTSearch.Clear()
                 ' The lookup is keyed on the lookup's display text, not its edit value.
-                DTSearch = FendarenServiceRef.FendarenServices.RadarPortFolioService.GetBoAAASSPIHstByDateStock(DtDate.DateTime, CmbStock.Text)
+                DTSearchDate = DtDate.DateTime
+                DTSearch = FendarenServiceRef.FendarenServices.RadarPortFolioService.GetBoAAASSPIHstByDateStock(DTSearchDate, CmbStock.Text)
                 If DTSearch.Rows.Count > 0 Then
                     GrpContent.Enabled = True
                     Select Case DTSearch.Item(0).SPPITestResult
@@ -164,7 +166,7 @@ Public Class FormSPPIResultOverwrite
             MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             'update Data in Master
-            FendarenServiceRef.FendarenServices.RadarPortFolioService.UpdateMstFromSPPIHst(DtDate.DateTime)
+            FendarenServiceRef.FendarenServices.RadarPortFolioService.UpdateMstFromSPPIHst(DTSearchDate)
 
             ' Resetting clears the stock and disables Save, so another search is needed before the
             ' next save.
