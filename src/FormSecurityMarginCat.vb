@@ -48,6 +48,9 @@ Public Class FormSecurityMarginCat
                     CmbCurrency.SetMyValue(DT(0).Currency.ToString)
                     calcLimit.Text = DT(0).Limit
                 Else
+                    M_bNewRecord = True
+                    CmbStockCode.Enabled = True
+                    dtpDate.Enabled = True
                     dtpDate.EditValue = FendarenServices.UtilityService.GetBoBizDate(0, 0)
                     CmbStockCode.EditValue = ""
                     CmbCategory.EditValue = ""
@@ -139,6 +142,7 @@ Public Class FormSecurityMarginCat
                     DT(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                     DT(0).KeyInBy = SecurityManager.CurrentUser.U_ID
                 Else
+                    DT.Clear()
                     Dim v_drRow = DT.NewaaAAASecurityMarginCatSdfRow
                     v_drRow.HistoryDate = If(dtpDate.EditValue IsNot Nothing, CDate(dtpDate.EditValue), Nothing)
                     v_drRow.qStockCode = If(CmbStockCode.EditValue IsNot Nothing, CmbStockCode.EditValue.ToString, "")
