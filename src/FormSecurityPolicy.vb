@@ -229,9 +229,11 @@ Public Class FormSecurityPolicy
                 multiObj.Name = "Ctrl" & dtSetting(i).S_Name
                 DSPage.Controls.Add(multiObj)
 
-                MultiLines = 2
-                ' Every row advances the cursor by 25 + 2 = 27 px, e.g. 10 -> 37.
+                MultiLines += 2
+                ' A row advances the cursor by 25 + 2 = 27 px, e.g. 10 -> 37, plus any extra
+                ' memo height.
                 SetValue(DSPage.Tag, 1, GetValue(DSPage.Tag.ToString, 1) + 25 + MultiLines)
+                MultiLines = 0
 
                 If dtSetting(i).S_PutLineAfter = 1 Then
                     Dim objLine As New Label With {.Width = 500, .Height = 1, .AutoSize = False, .Text = "", .BackColor = Color.Black, .Top = GetValue(DSPage.Tag.ToString, 1) - 2, .Left = 5}
@@ -327,10 +329,12 @@ Public Class FormSecurityPolicy
                         End If
                     End If
 
+                    scope.Complete()
                     SaveSetting = True
                 Catch expt As System.Exception
                     ' A failure here is not rethrown; the caller sees False, so the form stays
                     ' open and shows no success message.
+                    ExceptionPolicy.HandleException(expt, "PresentationPolicy")
                     SaveSetting = False
                     scope.Dispose()
                 End Try
