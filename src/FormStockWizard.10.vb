@@ -59,10 +59,10 @@ Partial Public Class FormStockWizard
 
             dtpDerFAMaturityDate.DateTime = Today
 
-            ' These strings are parsed by CDate using the current culture's month names.
-            dtpDerSPIssueDate.DateTime = CDate("01-JAN-3000")
-            dtpDerSPGuaranteedDate.DateTime = CDate("01-JAN-3000")
-            dtpDerSPMaturityDate.DateTime = CDate("01-JAN-3000")
+            ' These dates default to 1 January 3000, built without any culture-dependent parsing.
+            dtpDerSPIssueDate.DateTime = New Date(3000, 1, 1)
+            dtpDerSPGuaranteedDate.DateTime = New Date(3000, 1, 1)
+            dtpDerSPMaturityDate.DateTime = New Date(3000, 1, 1)
             dtDerLNLCD.DateTime = Today
             dtDerLNNCD.DateTime = Today
 

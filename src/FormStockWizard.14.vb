@@ -130,9 +130,9 @@ Partial Public Class FormStockWizard
             drDerRow.qCPCode = cmbFwdCPCode.EditValue.ToString()
             drDerRow.Exchange = cmbFwdExchange.EditValue.ToString()
             ' A fixed far-future date fills the date columns that a forward does not use.
-            drDerRow.IssueDate = CDate("01-JAN-3000")
-            drDerRow.GuaranteedEndDate = CDate("01-JAN-3000")
-            drDerRow.MaturityDate = CDate("01-JAN-3000")
+            drDerRow.IssueDate = New Date(3000, 1, 1)
+            drDerRow.GuaranteedEndDate = New Date(3000, 1, 1)
+            drDerRow.MaturityDate = New Date(3000, 1, 1)
             drDerRow.fPriceMultiple = calcFwdMultiplier.Value
             drDerRow.iContractMultiple = 0
             drDerRow.mnSpotMthDep = 0
@@ -145,8 +145,8 @@ Partial Public Class FormStockWizard
             drDerRow.fStrikePrice = 0
             drDerRow.vaLinkedAsset = ""
             drDerRow.fIntRate = 0
-            drDerRow.dtLCD = CDate("01-JAN-3000")
-            drDerRow.dtNCD = CDate("01-JAN-3000")
+            drDerRow.dtLCD = New Date(3000, 1, 1)
+            drDerRow.dtNCD = New Date(3000, 1, 1)
             drDerRow.qCurrencyCode = cmbFwdHedgeCurr.EditValue
             drDerRow.qFloatCurrency = cmbFwdSettleCurr.EditValue
             drDerRow.iFrecuency = 0
