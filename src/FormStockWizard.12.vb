@@ -245,7 +245,7 @@ Partial Public Class FormStockWizard
 
         Dim i As Integer
         For i = 0 To TABType.TabPages.Count - 1
-            TABType.TabPages.Item(0).PageEnabled = False
+            TABType.TabPages.Item(i).PageEnabled = False
         Next
 
         ' Each type page is disabled first so that only the page for the chosen type is left
