@@ -305,7 +305,7 @@ Partial Public Class FormStockWizard
 
             Dim drNewBndSecurity As FendarenServiceRef.RS_SDFTran.dsSDFBond.aaBndSecurityPdfRow = dtNewBndSecurity.NewaaBndSecurityPdfRow
             drNewBndSecurity.ItemArray = dtBndSecurity(0).ItemArray
-            drNewBndSecurity.qBndLink = TxtDupNewCode.Text
+            drNewBndSecurity.qBndLink = Trim(TxtDupNewCode.Text)
             ' The duplicate is rejected before anything is sent when the copied NCD is earlier
             ' than the LCD, so nothing is saved.
             If drNewBndSecurity.NCD < drNewBndSecurity.LCD Then
