@@ -60,7 +60,7 @@ Partial Public Class FormStockWizard
 
                 ' Any result other than "0" counts as the code already being linked in
                 ' aaEqtSecurityPdf. The method then leaves before any save call.
-                Dim StrStockCode As String = FendarenServices.UtilityService.GetDesc("qEqtLink", "aaEqtSecurityPdf", "qEqtLink", TxtDupNewCode.Text, "")
+                Dim StrStockCode As String = FendarenServices.UtilityService.GetDesc("qEqtLink", "aaEqtSecurityPdf", "qEqtLink", Trim(TxtDupNewCode.Text), "")
                 If StrStockCode <> "0" Then
                     MessageBox.Show(MYLanguage.Str_StrategyStockCodeExist, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return blnDupEqt
@@ -69,7 +69,7 @@ Partial Public Class FormStockWizard
                 ' Assigning by position needs the RS_SDFEquity and RS_SDFTran equity tables to
                 ' keep the same column order.
                 dr2.ItemArray = dtaEquityCopy(0).ItemArray
-                dr2.qEqtLink = TxtDupNewCode.Text
+                dr2.qEqtLink = Trim(TxtDupNewCode.Text)
                 dtaEquity.Rows.Add(dr2)
 
                 ' Report attributes are copied per row with the fund code kept, so fund-specific
@@ -105,6 +105,7 @@ Partial Public Class FormStockWizard
 
                 ' The security, equity, report and compliance rows go to the service in one call.
                 blnDupEqt = FendarenServices.SDFTranService.DupEqtStockSecurityWizard(dtaSecurity, dtaEquity, dtaGen, dtaCom)
+                If blnDupEqt Then ts.Complete()
             Catch ex As Exception
                 ts.Dispose()
                 ' The exception is rethrown only when the PresentationPolicy asks for it.
@@ -181,9 +182,9 @@ Partial Public Class FormStockWizard
             dtaSecurity.Rows.Add(dr)
 
             dr2 = dtaCash.NewaaCshSecurityPdfRow
-            ' qCshLink takes the untrimmed text, while qStockCode and qCshLink on the security row
-            ' use the trimmed value.
-            dr2.qCshLink = TxtDupNewCode.Text
+            ' qCshLink takes the trimmed text, the same value as qStockCode and qCshLink on the
+            ' security row.
+            dr2.qCshLink = Trim(TxtDupNewCode.Text)
             ' An empty counterparty is stored as "N/A". IIf evaluates both branches, so EditValue
             ' is read twice.
             dr2.qCPCode = IIf(cmbDupNewCshCP.EditValue = "", "N/A", cmbDupNewCshCP.EditValue)
@@ -306,6 +307,7 @@ Partial Public Class FormStockWizard
                 Next
 
                 blnDupDer = FendarenServices.SDFTranService.DupDerStockSecurityWizard(dtaSecurity, dtaDer, dtaGen, dtaCom)
+                If blnDupDer Then ts.Complete()
 
             Catch ex As Exception
                 ts.Dispose()
@@ -355,7 +357,7 @@ Partial Public Class FormStockWizard
 
                 ' The check looks in aaUTFSecurityPdf for qUTFLink. As with equities, any result
                 ' other than "0" stops the copy before saving.
-                Dim StrStockCode As String = FendarenServices.UtilityService.GetDesc("qUTFLink", "aaUTFSecurityPdf", "qUTFLink", TxtDupNewCode.Text, "")
+                Dim StrStockCode As String = FendarenServices.UtilityService.GetDesc("qUTFLink", "aaUTFSecurityPdf", "qUTFLink", Trim(TxtDupNewCode.Text), "")
 
                 If StrStockCode <> "0" Then
                     MessageBox.Show(MYLanguage.Str_StrategyStockCodeExist, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -366,7 +368,7 @@ Partial Public Class FormStockWizard
                 ' Positional copy from the RS_RadarUTF table into the RS_SDFTran one. Both must
                 ' share a column order.
                 dr2.ItemArray = dtaUTFCopy(0).ItemArray
-                dr2.qUTFLink = TxtDupNewCode.Text
+                dr2.qUTFLink = Trim(TxtDupNewCode.Text)
                 ' This row is stamped from UtilityService.g_dtSysNow. The security, report and
                 ' compliance rows use Date.Now.
                 dr2.KeyInDate = FendarenServices.UtilityService.g_dtSysNow
@@ -404,6 +406,7 @@ Partial Public Class FormStockWizard
                 ' The return value of DupUTFStockSecurityWizard becomes the method's result.
                 ' blnDupEqt keeps the name used in the equity copy.
                 blnDupEqt = FendarenServices.SDFTranService.DupUTFStockSecurityWizard(dtaSecurity, dtaUTF, dtaGen, dtaCom)
+                If blnDupEqt Then ts.Complete()
 
             Catch ex As Exception
                 ts.Dispose()
