@@ -670,7 +670,7 @@ Partial Public Class FormStockWizard
 		' items from the designer. With fewer, this line throws ArgumentOutOfRangeException.
 		RadioDerRSRateIndex.Properties.Items(0).Description = MYLanguage.Str_KLIBOR
 		RadioDerRSRateIndex.Properties.Items(1).Description = MYLanguage.Str_LIBOR
-		cmbDerRSBasis.Text = MYLanguage.Str_No
+		cmbDerRSBasis.Text = MYLanguage.Str_ExcelBasis30360
 
 
 		cmbDerSPExcelBasis.Properties.Items.Add(MYLanguage.Str_ExcelBasis30360)
