@@ -207,6 +207,7 @@ Partial Public Class FormStockWizard
                     Me.Close()
                     Dim oForm As New FormLimitWizard
                     oForm.ShowDialog()
+                    oForm.Dispose()
                 End If
                 If chkVetoWiz.CheckState = CheckState.Checked Then
                     Me.Close()
@@ -215,17 +216,20 @@ Partial Public Class FormStockWizard
                     ' before it is shown.
                     objForm.init()
                     objForm.ShowDialog()
+                    objForm.Dispose()
                 End If
                 If chkRptAttWiz.CheckState = CheckState.Checked Then
                     Me.Close()
                     Dim oForm As New FormReportAttributeWizard
                     oForm.ShowDialog()
+                    oForm.Dispose()
                 End If
 
                 If chkDevEvtWiz.CheckState = CheckState.Checked Then
                     Me.Close()
                     Dim oForm As New FormDevEvtNUnderlyingSdf
                     oForm.ShowDialog()
+                    oForm.Dispose()
                 End If
                 ' Also closes the form when no follow-on wizard is checked.
                 Me.Close()
@@ -338,6 +342,7 @@ Partial Public Class FormStockWizard
             ' Opens the stock mapping list modally. The wizard waits until that list is closed.
             Dim objFormMapping As New FormCTMMapStockList
             objFormMapping.ShowDialog()
+            objFormMapping.Dispose()
         Catch ex As System.Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
