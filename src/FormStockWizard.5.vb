@@ -37,6 +37,7 @@ Partial Public Class FormStockWizard
                     Case "CMBBNDISSUERCODE"
                         Dim newForm As New FormIssuerGroupCode
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBBNDACCTYPE"
                         ' AutoWizard screens are picked by a name string. Each name is shared by
                         ' the matching field on every tab, so all currency fields open
@@ -65,10 +66,12 @@ Partial Public Class FormStockWizard
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBBNDTRUSTEE"
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBBNDVALMETHOD"
                         AutoWizard.ShowNewRecord("IaaAAAValuationMethodSdf")
                     Case "CMBBNDRATINGAGENCY"
@@ -85,6 +88,7 @@ Partial Public Class FormStockWizard
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBCSHACCTYPE"
                         AutoWizard.ShowNewRecord("IBoAAAGLAssetCodeSdf")
                     Case "CMBCSHASSETCLASS"
@@ -102,6 +106,7 @@ Partial Public Class FormStockWizard
                     Case "CMBEQTISSUERCODE"
                         Dim newForm As New FormIssuerGroupCode
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBEQTKLSESECTOR"
                         AutoWizard.ShowNewRecord("IaaAAASectorKLSESdf")
                     Case "CMBEQTINTSECTOR"
@@ -128,6 +133,7 @@ Partial Public Class FormStockWizard
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBDERCURCODE"
                         AutoWizard.ShowNewRecord("IaaAAACurrencySdf")
                     Case "CMBDERTYPE"
@@ -149,10 +155,12 @@ Partial Public Class FormStockWizard
                     Case "CMBDERISSUERCODE"
                         Dim newForm As New FormIssuerGroupCode
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBDERDCICURRPAIR"
                         Dim NewForm As New FormCurrencyPairSdf
                         NewForm.Init()
                         NewForm.ShowDialog()
+                        NewForm.Dispose()
                     Case "CMBDERVALMETHOD"
                         AutoWizard.ShowNewRecord("IaaAAAValuationMethodSdf")
                     Case "CMBDERCFFIXCURR", "CMBDERCFFLOATCURR"
@@ -163,6 +171,7 @@ Partial Public Class FormStockWizard
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBFRXACCTYPE"
                         AutoWizard.ShowNewRecord("IBoAAAGLAssetCodeSdf")
                     Case "CMBFRXASSETCLASS"
@@ -181,6 +190,7 @@ Partial Public Class FormStockWizard
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBFWDACCTYPE"
                         AutoWizard.ShowNewRecord("IBoAAAGLAssetCodeSdf")
                     Case "CMBFWDVALMETHOD"
@@ -197,21 +207,25 @@ Partial Public Class FormStockWizard
                         Dim NewForm As New FormCurrencyPairSdf
                         NewForm.Init()
                         NewForm.ShowDialog()
+                        NewForm.Dispose()
                     Case "CMBFWDEXCHANGE"
                         AutoWizard.ShowNewRecord("IaaAAAExchangeSdf")
                     Case "CMBFWDISSUERCODE"
                         Dim newForm As New FormIssuerGroupCode
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBIRSCURRPAIR"
                         Dim NewForm As New FormCurrencyPairSdf
                         NewForm.Init()
                         NewForm.ShowDialog()
+                        NewForm.Dispose()
                     Case "CMBIRSROUNDCURR", "CMBIRSSETTLECURR", "CMBIRSSTOCKCURRENCY"
                         AutoWizard.ShowNewRecord("IaaAAACurrencySdf")
                     Case "CMBIRSCPCODE"
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBIRSASSETCLASS"
                         AutoWizard.ShowNewRecord("IaaAAAAssetClassSdf")
                     Case "CMBIRSCOMPLIANCEASSETCLASS"
@@ -225,18 +239,21 @@ Partial Public Class FormStockWizard
                     Case "CMBIRSISSUERCODE"
                         Dim newForm As New FormIssuerGroupCode
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBIRSVALMETHOD"
                         AutoWizard.ShowNewRecord("IaaAAAValuationMethodSdf")
                     Case "CMBLNCURRPAIR"
                         Dim NewForm As New FormCurrencyPairSdf
                         NewForm.Init()
                         NewForm.ShowDialog()
+                        NewForm.Dispose()
                     Case "CMBLNROUNDCURR", "CMBLNSETTLECURR", "CMBLNSTOCKCURRENCY"
                         AutoWizard.ShowNewRecord("IaaAAACurrencySdf")
                     Case "CMBLNCPCODE"
                         Dim newForm As New FormCounterParty
                         newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBLNASSETCLASS"
                         AutoWizard.ShowNewRecord("IaaAAAAssetClassSdf")
                     Case "CMBLNCOMPLIANCEASSETCLASS"
@@ -250,14 +267,18 @@ Partial Public Class FormStockWizard
                     Case "CMBLNISSUERCODE"
                         Dim newForm As New FormIssuerGroupCode
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBLNVALMETHOD"
                         AutoWizard.ShowNewRecord("IaaAAAValuationMethodSdf")
                     Case "CMBUTFCPCODE"
                         Dim newForm As New FormCounterParty
+                        newForm.Init()
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBUTFCOMPANYID"
                         Dim newCompany As New FormCompanyWizard
                         newCompany.ShowDialog()
+                        newCompany.Dispose()
                     Case "CMBUTFBANKACCCODE"
                         AutoWizard.ShowNewRecord("IaaAAABankAccountSdf")
                     Case "CMBUTFBENCHMARK"
@@ -277,6 +298,7 @@ Partial Public Class FormStockWizard
                     Case "CMBUTFISSUERCODE"
                         Dim newForm As New FormIssuerGroupCode
                         newForm.ShowDialog()
+                        newForm.Dispose()
                     Case "CMBUTFKLSESECTOR"
                         AutoWizard.ShowNewRecord("IaaAAASectorKLSESdf")
                     Case "CMBUTFINTSECTOR"
