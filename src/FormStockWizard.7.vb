@@ -175,13 +175,12 @@ Partial Public Class FormStockWizard
 
     End Function
 
-    Private Sub TxtBndIssuedSize_EditValueChanged(sender As Object, e As EventArgs) Handles TxtBndIssuedSize.EditValueChanged
+    Private Sub TxtBndIssuedSize_EditValueChanged(sender As Object, e As EventArgs) Handles TxtBndIssuedSize.Leave
 
         Try
             If Me.TxtBndIssuedSize.Text.Length <> 0 Then
-                ' Two decimals with digit grouping turn 1234567 into 1,234,567.00. Setting Text
-                ' raises this handler again, but reformatting already formatted text gives the
-                ' same string, so it stops.
+                ' Two decimals with digit grouping turn 1234567 into 1,234,567.00. The text is
+                ' reformatted once the field is left, so typing is not interrupted.
                 TxtBndIssuedSize.Text = FormatNumber(TxtBndIssuedSize.Text, 2, TriState.False, TriState.UseDefault, TriState.True)
             End If
 
@@ -271,7 +270,7 @@ Partial Public Class FormStockWizard
         Try
             ' Only the focused row gets the rank list. The shared cmbRank is reloaded with that
             ' agency's ranks each time it is shown.
-            If e.Column.FieldName = "qRank" And e.RowHandle = gvAgency.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "qRank" And e.RowHandle = gvAgency.FocusedRowHandle Then
                 Dim sRatingAgency As String = CStr(gvAgency.GetFocusedRowCellValue("Agency"))
                 ' The agency name has its apostrophes doubled because it is placed inside the
                 ' filter string.
