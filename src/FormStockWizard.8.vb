@@ -201,6 +201,7 @@ Partial Class FormStockWizard
 
             If dtCash.Item(0).RebatableFlag = True Then
                 CmbCshRebatableFlag.SelectedIndex = 1
+                calCshRebatableRate.EditValue = SDFTranService.GetSecurityByStockCode(CmbStockCode.EditValue.ToString)(0).RebateFeeRate
             Else
                 CmbCshRebatableFlag.SelectedIndex = 0
             End If
