@@ -50,7 +50,6 @@ Partial Public Class FormStockWizard
                     CmbEqtDecla.Enabled = True
                     Me.CmbEqtDecla.SelectedIndex = dsCheckStock(0).Inactive
                 End If
-                Me.CmbEqtDecla.SelectedIndex = dsCheckStock(0).Inactive
                 Me.txtEqtPaidUpCap.Text = CStr(dsEqtSecurityPdf(0).PaidUpCapital)
                 ' True maps to index 1 and False to index 0, the same mapping SaveEQT uses to read
                 ' it back.
