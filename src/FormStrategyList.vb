@@ -140,13 +140,14 @@ Public Class FormStrategyList
                     Using scope As New System.Transactions.TransactionScope
                         Try
                             ' Complete is reached only when both updates succeed; an error is
-                            ' caught here and not passed on, and the grid is still reloaded.
+                            ' caught and reported here, and the grid is still reloaded.
                             FendarenServiceRef.FendarenServices.SDFTranService.UpdateStrategy(qMasterData)
                             FendarenServiceRef.FendarenServices.SDFTranService.UpdateStrategyStockSdf(qData)
                             scope.Complete()
 
                         Catch ex As Exception
                             scope.Dispose()
+                            ExceptionPolicy.HandleException(ex, "PresentationPolicy")
                         End Try
                     End Using
 
@@ -163,9 +164,10 @@ Public Class FormStrategyList
         Try
             If GvData.FocusedRowHandle >= 0 Then
                 '' Create an Instance of the form
-                Dim qForm As New FormStrategyWizard(GvData.GetFocusedRowCellValue("qStrategyCode").ToString, GvData.GetFocusedRowCellValue("StrategyName").ToString)
-                ' The dialog blocks until the wizard closes, so the reload picks up its changes.
-                qForm.ShowDialog()
+                Using qForm As New FormStrategyWizard(GvData.GetFocusedRowCellValue("qStrategyCode").ToString, GvData.GetFocusedRowCellValue("StrategyName").ToString)
+                    ' The dialog blocks until the wizard closes, so the reload picks up its changes.
+                    qForm.ShowDialog()
+                End Using
                 FillGrid()
             End If
         Catch ex As Exception
