@@ -154,7 +154,7 @@ Public Class FormStrategyPercent
 
             ' The edit path skips validation because both lookups were preset and disabled by the
             ' constructor.
-            If M_bNewRecord = False Then
+            If M_bNewRecord = False AndAlso DT.Rows.Count > 0 Then
 
                 DT(0).StrategyPercentage = TxtPercent.EditValue
                 DT(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow
