@@ -47,8 +47,9 @@ Public Class FormStrategyWizard
             ' Button indexes follow the designer order: 0 is edit and 1 is delete, matching the
             ' tips set in ApplyUIText.
             If e.Button.Index = 0 Then 'EditStock
-                Dim frm As New FormStrategyPercent(GridView.GetFocusedRowCellValue("qStrategyCode").ToString, GridView.GetFocusedRowCellValue("qStockCode").ToString)
-                frm.ShowDialog()
+                Using frm As New FormStrategyPercent(GridView.GetFocusedRowCellValue("qStrategyCode").ToString, GridView.GetFocusedRowCellValue("qStockCode").ToString)
+                    frm.ShowDialog()
+                End Using
                 FillGrid()
             ElseIf e.Button.Index = 1 Then 'Delete Stock
                 If MessageBox.Show(MYLanguage.Str_DeleteRequest & "?", MYLanguage.Stt_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
@@ -96,8 +97,9 @@ Public Class FormStrategyWizard
     Private Sub BtnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
         Try
             ' lblCode holds m_Code from the constructor.
-            Dim frm As New FormStrategyPercent(lblCode.Text, "")
-            frm.ShowDialog()
+            Using frm As New FormStrategyPercent(lblCode.Text, "")
+                frm.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -108,12 +110,11 @@ Public Class FormStrategyWizard
 
     Private Function CalCashBal() As Double
         Try
-            Dim Total As Integer = 100
+            Dim Total As Double = 100
             For i As Integer = 0 To DT.Rows.Count - 1
-                ' CInt rounds each share to a whole number, with halves going to even, before
-                ' subtracting. Shares of 30 and 25.5 give 100 - 30 - 26 = 44, while the grid
-                ' footer sums to 55.5.
-                Total = Total - CInt(DT(i)("StrategyPercentage"))
+                ' Each share is subtracted at its full value. Shares of 30 and 25.5 give
+                ' 100 - 30 - 25.5 = 44.5, matching the grid footer sum of 55.5.
+                Total = Total - CDbl(DT(i)("StrategyPercentage"))
             Next
             CalCashBal = Total
         Catch ex As Exception
