@@ -30,7 +30,7 @@ Public Class FormTargetEOD
             If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
 
                 LoadCmbCtrl(sender)
-                sender.showpopup()
+                If Not (sender Is CmbStockCode AndAlso CmbProductType.Text = "") Then sender.showpopup()
 
             End If
         Catch ex As Exception
@@ -89,7 +89,7 @@ Public Class FormTargetEOD
                     If CmbProductType.Text = "" Then
                         MsgBox("Please Select Product Type before selecting Stock Code.",
                                MsgBoxStyle.Exclamation, "Error in Getting Stock Code")
-
+                        Exit Sub
                     End If
                     Dim v_sProductType As String =
                         CmbProductType.Text
