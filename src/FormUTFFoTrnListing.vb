@@ -384,7 +384,7 @@ Public Class FormUTFFoTrnListing
                     ' This path sets the _UI date to 01-JAN-3000, while the unpaired switch path
                     ' above uses dtBizDate, so the caller sees a different date depending on the
                     ' path taken.
-                    dtValueDate_UI = CDate("01-JAN-3000")
+                    dtValueDate_UI = New Date(3000, 1, 1)
                     bMatchSwitchPair = False
                 End If
 
@@ -441,9 +441,10 @@ Public Class FormUTFFoTrnListing
 
                 If FendarenServices.RadarUTFService.CancelFOUTFTrn(sTrnIDList) Then
                     MessageBox.Show("Trade Cancelled", "Cancel Trade", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    ' Initialise clears the data source, so the grid stays empty after a cancel
-                    ' until GetUTFFoListing runs again.
+                    ' Initialise clears the data source, and GetUTFFoListing then reloads the
+                    ' remaining trades.
                     Call Initialise()
+                    Call GetUTFFoListing()
                 End If
 
             End If
