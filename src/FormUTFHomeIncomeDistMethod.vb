@@ -160,8 +160,9 @@ Public Class FormUTFHomeIncomeDistMethod
         Dim objDt As RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable
         Try
             ' Or does not short-circuit, so Validate always runs and marks blank fields. A checked
-            ' ChkAllFund lets the save go ahead whatever Validate returns.
-            If dvpIncDist.Validate Or ChkAllFund.Checked Then
+            ' ChkAllFund lets the save go ahead when the stock code is filled and passes its own
+            ' validation.
+            If dvpIncDist.Validate Or (ChkAllFund.Checked AndAlso cmbStockCode.Text <> "" AndAlso dvpIncDist.Validate(cmbStockCode)) Then
                 objDt = New RS_RadarUTF.DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable
 
                 If m_FundCode = "" And m_StockCode = "" Then
