@@ -187,7 +187,7 @@ Partial Class UcUTFInterSwitch
         Me.gvSwitch.FieldName = "Switch"
         Me.gvSwitch.MinWidth = 21
         Me.gvSwitch.Name = "gvSwitch"
-        Me.gvSwitch.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, DevExpress.Data.SummaryMode.AllRows, "SwitchOutUnit", "SUM={0:0.##}")})
+        Me.gvSwitch.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, DevExpress.Data.SummaryMode.AllRows, "Switch", "SUM={0:0.##}")})
         Me.gvSwitch.Visible = True
         Me.gvSwitch.VisibleIndex = 5
         Me.gvSwitch.Width = 81
