@@ -125,7 +125,7 @@ Public Class UcUTFInterSwitch
             Next
 
             If rgMode.SelectedIndex = 1 Then
-                Dim decTotal As Double = 0
+                Dim decTotal As Decimal = 0
                 For intRow As Integer = 0 To dtData.Rows.Count - 1
                     ' Only ticked rows count toward the total; e.g. ticked rows of 60 and 40 give
                     ' 100.
@@ -133,6 +133,7 @@ Public Class UcUTFInterSwitch
                 Next
                 If decTotal <> 100 Then
                     MessageBox.Show("Total Inter-Switch In percentage must be 100%.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Exit Sub
                 End If
             End If
 
