@@ -153,7 +153,7 @@ Public Class FormUTFRSPList
                     DTRSPList(0).KeyInDate = FendarenServices.UtilityService.g_dtSysNow
                     DTRSPList(0).KeyInBy = FendarenServiceRef.SecurityManager.CurrentUser.U_ID
                     FendarenServices.RadarUTFService.UpdateRSPSdf(DTRSPList)
-                    MessageBox.Show(MYLanguage.Str_Save, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(MYLanguage.Str_Saved, MYLanguage.Str_Save, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.Close()
                 End If
             End If
