@@ -203,7 +203,7 @@ Public Class FormUTFTrnListing
                 ' Narrows the view rather than the table, so ReturnSelectedTran hands the caller
                 ' only the double-clicked row once the form closes. The row is matched on
                 ' transaction ID, fund, stock and trade date together.
-                DTUTF.DefaultView.RowFilter = "qEventTrxID ='" & EventRef & "' and qFundCode ='" & FundCode & "' and qStockCode ='" & StockCode & "' and TradeDate ='" & TradeDate & "'"
+                DTUTF.DefaultView.RowFilter = "qEventTrxID ='" & EventRef & "' and qFundCode ='" & Replace(FundCode & "", "'", "''") & "' and qStockCode ='" & Replace(StockCode & "", "'", "''") & "' and TradeDate ='" & TradeDate & "'"
                 Me.Close()
             End If
         Catch ex As Exception
