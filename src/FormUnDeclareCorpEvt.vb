@@ -68,7 +68,7 @@ Public Class FormUnDeclareCorpEvt
         Try
             Dim iDR As Integer = Me.BandedGridViewList.FocusedRowHandle
             If DT.Rows.Count > 0 Then
-                DT.Rows(iDR).Item("Delete") = RepoChkDelete.ValueChecked
+                Me.BandedGridViewList.GetDataRow(iDR).Item("Delete") = CType(sender, DevExpress.XtraEditors.CheckEdit).Checked
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
