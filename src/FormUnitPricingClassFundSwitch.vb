@@ -27,6 +27,7 @@ Public Class FormUnitPricingClassFundSwitch
     Dim sFundCodeToCurr As String = ""
     Dim sFundCodeFromCurr As String = ""
     Dim bEdit As Boolean = False
+    Dim bSaved As Boolean = False
 
     Public Sub New()
         'This call is required by the Windows Form Designer
@@ -171,6 +172,7 @@ Public Class FormUnitPricingClassFundSwitch
 
     Private Sub SaveData()
 
+        bSaved = False
         Try
 
             Dim dt As New DsProGenUp.BoAAAUPricingSwitchTrnDataTable
@@ -198,6 +200,7 @@ Public Class FormUnitPricingClassFundSwitch
             ' Whatever the service returns is shown to the user as is. Exceptions go to the
             ' exception policy.
             MsgBox(UnitPricingService.UpdateUPricingSwitchTrn(dt))
+            bSaved = True
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -222,8 +225,9 @@ Public Class FormUnitPricingClassFundSwitch
                 ' the dialog closes.
                 Select Case UCase(sender.Name)
                     Case "CMBCURRPAIR"
-                        Dim frm As New FormCurrencyPairSdf
-                        frm.ShowDialog()
+                        Using frm As New FormCurrencyPairSdf
+                            frm.ShowDialog()
+                        End Using
                 End Select
             End If
 
@@ -299,11 +303,12 @@ Public Class FormUnitPricingClassFundSwitch
             ' alone.
             If dvpSW.Validate Then
                 SaveData()
+                If Not bSaved Then Exit Sub
 
                 ' In new-entry mode the form resets for the next switch and keeps the value date.
                 ' In edit mode it closes.
                 If bEdit = False Then
-                    Init(False, dtValDate)
+                    Init(False, DateEditValueDate.DateTime)
 
                 Else
                     Close()
