@@ -119,8 +119,8 @@ Public Class FormUnitPricingDateInput
                 builder.Append(row(column.ColumnName).ToString())
                 builder.Append("</td><p>")
             Next
+            builder.Append("</tr><p>")
         Next
-        builder.Append("</tr><p>")
         builder.Append("</table><p>")
         builder.Append("</body>")
         builder.Append("</html>")
