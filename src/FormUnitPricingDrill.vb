@@ -36,7 +36,7 @@ Public Class FormUnitPricingDrill
             Dim v_sFieldName As String
             v_sFieldName = e.Column.FieldName
             Select Case v_sFieldName
-                Case "Unit Face Value", "Cost SC", "Cost FC", "Book Value", "Book Value 1Int", "Unrealised Gains Stock", "UnrealisedGainsExchg", "Ref Market Value FC", "Market Value SC", "Market Value FC", "Val Gains"
+                Case "Unit Face Value", "Cost SC", "Cost FC", "Book Value", "Book Value 1Int", "Unrealised Gains Stock", "Unrealised Gains Exchg", "Ref Market Value FC", "Market Value SC", "Market Value FC", "Val Gains"
                     ' Cells are text from FormatNumber with TriState.False for parentheses, so a
                     ' negative arrives as, for example, "-1,234.50". CDbl turns that back into
                     ' -1234.5 under the current culture. Only the field names listed above are
