@@ -83,9 +83,10 @@ Public Class FormUnitPricingFundIncomeDist
     Private Sub LoadRec()
         Try
             Dim sEventID As String = CStr(BandedGridViewFIDInput.GetFocusedRowCellValue("qEventID"))
-            Dim frmFID As New FormUnitPricingFundIncomeDistRec
-            frmFID.NewWithEventID(sEventID)
-            frmFID.ShowDialog()
+            Using frmFID As New FormUnitPricingFundIncomeDistRec
+                frmFID.NewWithEventID(sEventID)
+                frmFID.ShowDialog()
+            End Using
             ' The grid reloads after the dialog closes, whatever the user did in it.
             FillGrid(DateEditValueDate.DateTime)
         Catch ex As Exception
@@ -156,7 +157,7 @@ Public Class FormUnitPricingFundIncomeDist
         While iLastRow > 0
             i = i + 1
             If v_ObjSheet.Range(v_sCol & CStr(i)).value Is Nothing = False Then
-                If Len(v_ObjSheet.Range(v_sCol & CStr(i)).value.ToString()) > 0 Then
+                If Len(v_ObjSheet.Range(v_sCol & CStr(i)).value.ToString()) > 0 OrElse CBool(v_ObjSheet.Range(v_sCol & CStr(i)).HasFormula) Then
                     iLastRow = iLastRow - 1
                 End If
             End If
@@ -196,8 +197,9 @@ Public Class FormUnitPricingFundIncomeDist
 
     Private Sub ToolStripButtonNew_Click(sender As Object, e As EventArgs) Handles ToolStripButtonNew.Click
         Try
-            Dim frmFID As New FormUnitPricingFundIncomeDistRec
-            frmFID.ShowDialog()
+            Using frmFID As New FormUnitPricingFundIncomeDistRec
+                frmFID.ShowDialog()
+            End Using
             FillGrid(DateEditValueDate.DateTime)
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
