@@ -412,7 +412,7 @@ Public Class FormUnitPricingFundIncomeDistRec
                     Me.Close()
 
 
-                ElseIf v_sEventID <> "N" Then
+                ElseIf FendarenServices.UnitPricingService.GetFundIncomeDistEventByEventID(cmbEventID.Text).Rows.Count > 0 Then
 
                     ' Reloads the stored row for this event ID and overwrites every field with the
                     ' form values, so the whole row is sent back.
