@@ -542,7 +542,7 @@ Public Class FormUnitPricingMultiClassSdf
         For index = 0 To DTMCListSelected.Rows.Count - 1
             If DTMCListSelected(index).RowState <> DataRowState.Deleted Then
                 If c <> "" Then c = c & ","
-                c = c & "'" & DTMCListSelected(index).qFundCode.ToString & "'"
+                c = c & "'" & Replace(DTMCListSelected(index).qFundCode.ToString, "'", "''") & "'"
             End If
         Next
         If c = "" Then c = "''"
@@ -557,7 +557,7 @@ Public Class FormUnitPricingMultiClassSdf
         For index = 0 To DTBaseListSelected.Rows.Count - 1
             If DTBaseListSelected(index).RowState <> DataRowState.Deleted Then
                 If c <> "" Then c = c & ","
-                c = c & "'" & DTBaseListSelected(index).BaseFundCode.ToString & "'"
+                c = c & "'" & Replace(DTBaseListSelected(index).BaseFundCode.ToString, "'", "''") & "'"
             End If
         Next
         If c = "" Then c = "''"
