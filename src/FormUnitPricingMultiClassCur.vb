@@ -161,6 +161,7 @@ Public Class FormUnitPricingMultiClassCur
 
     Private Sub cmb_EditValueChanged(sender As Object, e As EventArgs) Handles cmbMultiClassFund.EditValueChanged, dtpValueDate.EditValueChanged
         Try
+            btnDelete.Enabled = False
             If cmbMultiClassFund.EditValue <> "" And cmbFundCode.EditValue <> "" Then
                 Dim dttUPTrn As New DataTable
                 ' The lookup uses only the multi-class fund and the value date, not the base fund.
@@ -170,6 +171,8 @@ Public Class FormUnitPricingMultiClassCur
                     ' existing record has been shown.
                     txtUnitRatio.Text = dttUPTrn(0).Item("UnitRatio")
                     btnDelete.Enabled = True
+                Else
+                    txtUnitRatio.Text = ""
                 End If
             End If
 
@@ -204,6 +207,7 @@ Public Class FormUnitPricingMultiClassCur
         Try
             ' Any change of base fund clears the multi-class choice and the ratio, because the
             ' multi-class list depends on sBaseFundCode.
+            btnDelete.Enabled = False
             If cmbFundCode.EditValue <> "" Then
                 sBaseFundCode = CStr(cmbFundCode.EditValue)
                 cmbMultiClassFund.Enabled = True
