@@ -89,8 +89,8 @@ Public Class FormUnitPricingPayment
 
     End Sub
     Private Sub Init(v_dtValDate As Date)
-        ' When the caller omits the date, Nothing for a Date is 01/01/0001, not an empty editor.
-        DateEditValueDate.EditValue = v_dtValDate
+        ' When the caller omits the date, Nothing for a Date is 01/01/0001, so today's date is shown instead.
+        DateEditValueDate.EditValue = If(v_dtValDate = Nothing, Date.Today, v_dtValDate)
         ModClientUtility.QuickCMBLoad("STOCKCYCLE", CmbCycle, Nothing, Nothing, Nothing, Nothing, Nothing, 0, 1)
         CmbCycle.ItemIndex = 0
         ' Index 1 is "Unit Trust" and 0 is "Non Unit Trust", in the order of the designer's items.
