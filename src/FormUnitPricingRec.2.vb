@@ -11,6 +11,7 @@ Partial Public Class FormUnitPricingRec
             ' the form-level values. ShowDialog blocks until the drill-down closes.
             frmDrill = New FormUnitPricingDrill(VarFundCode, VarValDate, VarLstValDate, "Investment", Me.GridViewInv.GetFocusedRowCellValue("Items"), VarUPMultiClassType, VarMCR, VarExchgRate, VarMCFCurrency, VarFundCode)
             frmDrill.ShowDialog()
+            frmDrill.Dispose()
         Catch ex As Exception
             ' HandleException returns True when the policy asks for a rethrow; otherwise the error
             ' is handled and the double-click is ignored.
@@ -24,6 +25,7 @@ Partial Public Class FormUnitPricingRec
             Dim frmDrill As FormUnitPricingDrill
             frmDrill = New FormUnitPricingDrill(VarFundCode, VarValDate, VarLstValDate, "Cash Flag", Me.GridViewCF.GetFocusedRowCellValue("Items"), VarUPMultiClassType, VarMCR, VarExchgRate, VarMCFCurrency, VarFundCode)
             frmDrill.ShowDialog()
+            frmDrill.Dispose()
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -35,6 +37,7 @@ Partial Public Class FormUnitPricingRec
             Dim frmDrill As FormUnitPricingDrill
             frmDrill = New FormUnitPricingDrill(VarFundCode, VarValDate, VarLstValDate, "Fee and Charges", Me.GridViewFee.GetFocusedRowCellValue("Items"), VarUPMultiClassType, VarMCR, VarExchgRate, VarMCFCurrency, VarFundCode)
             frmDrill.ShowDialog()
+            frmDrill.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -108,7 +111,7 @@ Partial Public Class FormUnitPricingRec
             End If
 
             Dim iRowInColZAll As Integer
-            iRowInColZAll = GridViewCheckZero.GetRowHandle(e.RowHandle)
+            iRowInColZAll = e.RowHandle
 
             Dim varItemCheck As String = ""
             varItemCheck = GridViewCheckZero.GetRowCellValue(iRowInColZAll, "Items")
@@ -142,7 +145,7 @@ Partial Public Class FormUnitPricingRec
             End If
 
             Dim iRowInColZAll As Integer
-            iRowInColZAll = Me.GridViewCheckZeroAll.GetRowHandle(e.RowHandle)
+            iRowInColZAll = e.RowHandle
 
             Dim varItemCheck As String = ""
             varItemCheck = Me.GridViewCheckZeroAll.GetRowCellValue(iRowInColZAll, "Items")
@@ -185,6 +188,7 @@ Partial Public Class FormUnitPricingRec
         ' so -1234.5 shows as (1234.50), with digit grouping set by the culture. The text must
         ' parse as a number. Unlike the cell handlers, these footer handlers have no Try, so a
         ' failure is not routed through PresentationPolicy.
+        If String.IsNullOrEmpty(e.Info.DisplayText) OrElse e.Info.Value Is Nothing OrElse Convert.IsDBNull(e.Info.Value) Then Exit Sub
         e.Info.DisplayText = FormatNumber(e.Info.DisplayText, 2, TriState.True, TriState.True)
         ' The red colour is tested on the raw summary Value, not on the bracketed text just built.
         If CDbl(e.Info.Value) < 0 Then
@@ -193,6 +197,7 @@ Partial Public Class FormUnitPricingRec
     End Sub
 
     Private Sub GridViewFee_CustomDrawFooterCell(sender As Object, e As DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs) Handles GridViewFee.CustomDrawFooterCell
+        If String.IsNullOrEmpty(e.Info.DisplayText) OrElse e.Info.Value Is Nothing OrElse Convert.IsDBNull(e.Info.Value) Then Exit Sub
         e.Info.DisplayText = FormatNumber(e.Info.DisplayText, 2, TriState.True, TriState.True)
         If CDbl(e.Info.Value) < 0 Then
             e.Appearance.ForeColor = Color.Red
@@ -200,6 +205,7 @@ Partial Public Class FormUnitPricingRec
     End Sub
 
     Private Sub GridViewUnit_CustomDrawFooterCell(sender As Object, e As DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs) Handles GridViewUnit.CustomDrawFooterCell
+        If String.IsNullOrEmpty(e.Info.DisplayText) OrElse e.Info.Value Is Nothing OrElse Convert.IsDBNull(e.Info.Value) Then Exit Sub
         e.Info.DisplayText = FormatNumber(e.Info.DisplayText, 2, TriState.True, TriState.True)
         If CDbl(e.Info.Value) < 0 Then
             e.Appearance.ForeColor = Color.Red
@@ -207,6 +213,7 @@ Partial Public Class FormUnitPricingRec
     End Sub
 
     Private Sub GridViewCF_CustomDrawFooterCell(sender As Object, e As DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs) Handles GridViewCF.CustomDrawFooterCell
+        If String.IsNullOrEmpty(e.Info.DisplayText) OrElse e.Info.Value Is Nothing OrElse Convert.IsDBNull(e.Info.Value) Then Exit Sub
         e.Info.DisplayText = FormatNumber(e.Info.DisplayText, 2, TriState.True, TriState.True)
         If CDbl(e.Info.Value) < 0 Then
             e.Appearance.ForeColor = Color.Red

@@ -133,6 +133,7 @@ Partial Public Class FormUnitPricingRec
             If GridView5.GetRowCellValue(e.RowHandle, "Items") = "Fee Calc. Method" And GridView5.GetRowCellValue(e.RowHandle, "Value") = "F" Then
                 Dim FormFormulaFee1 As New FormFormulaFee(VarFundCode, VarValDate)
                 FormFormulaFee1.ShowDialog()
+                FormFormulaFee1.Dispose()
                 Exit Sub
             End If
 
@@ -150,6 +151,7 @@ Partial Public Class FormUnitPricingRec
             If CStr(GridView5.GetFocusedRowCellValue("Items")) = "Fee Calc. Method" And CStr(GridView5.GetFocusedRowCellValue("Value")) = "F" Then
                 Dim FormFormulaFee1 As New FormFormulaFee(VarFundCode, VarValDate)
                 FormFormulaFee1.ShowDialog()
+                FormFormulaFee1.Dispose()
                 Exit Sub
             End If
         Catch ex As Exception
