@@ -51,9 +51,9 @@ Partial Public Class FormUnitPricingRec
             Dim iC6CheckVal As Integer
             iC6CheckVal = dtGrid(0).Item("CheckVal")
             Dim dSum As Double
-            ' Signed checks are summed before the test, so C3 = 5 and C2 = -5 give 0 and fall
-            ' through to the C1/C5 test below.
-            dSum = dC4CheckZeroAll + dC3BSPL + dC2TBvsGAV + iC6CheckVal
+            ' Absolute values of the checks are summed before the test, so C3 = 5 and C2 = -5
+            ' give 10 and do not cancel out.
+            dSum = Math.Abs(dC4CheckZeroAll) + Math.Abs(dC3BSPL) + Math.Abs(dC2TBvsGAV) + Math.Abs(iC6CheckVal)
             If dSum <> 0 Then
                 ' A total of exactly 1 or -1 counts as a warning, not an error.
                 If Math.Abs(dSum) > 1 Then '1 = Error
@@ -203,7 +203,7 @@ Partial Public Class FormUnitPricingRec
                 Dim dtBaseFundLst As New DataTable
                 ' The rounding for the base fund price comes from the stored pricing row for
                 ' this fund and valuation date.
-                Dim iRndingBF As Integer = FendarenServices.UtilityService.GetDesc("PubPriceRnding", "BoAAAUPricingTrn", "qFundCode", v_sFundCode, " AND qValDate = '" & v_dtValDate & "'")
+                Dim iRndingBF As Integer = FendarenServices.UtilityService.GetDesc("PubPriceRnding", "BoAAAUPricingTrn", "qFundCode", v_sFundCode, " AND qValDate = '" & v_dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'")
                 dtBaseFund = FendarenServices.UnitPricingService.GetUPricingTrnExtByDateByFund(v_sFundCode, v_dtValDate.Date)
                 dtBaseFundLst = FendarenServices.UnitPricingService.GetUPricingTrnExtByDateByFund(v_sFundCode, dtCurrLstValDate.Date)
                 PopulatedGrid(GridMultiClass, GridViewMultiClass, "MULTICLASS", MYLanguage.Str_BaseFundDetails,
