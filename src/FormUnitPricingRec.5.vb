@@ -81,7 +81,7 @@ Partial Public Class FormUnitPricingRec
                     'ADDED 20240814
                     dtDataRow(v_dtValDate) = v_DTTodayUPData(0)("DollarCreated") + v_DTTodayUPData(0)("DollarRedeem") + v_DTTodayUPData(0)("DollarReInvest") + v_DTTodayUPData(0)("DollarBonus") + v_DTTodayUPData(0)("EqualCreditAmt") + v_DTTodayUPData(0)("ContRedeemAmt")
 
-                    dtDataRow("Difference") = CDbl(dtDataRow("Prev " & v_dtLstValDate)) - CDbl(dtDataRow(v_dtValDate))
+                    dtDataRow("Difference") = CDbl(dtDataRow(v_dtValDate)) - CDbl(dtDataRow("Prev " & v_dtLstValDate))
                 Else
                     ' Only the first row of each day's table is read, so both tables need at least
                     ' one row or this indexing throws.
