@@ -48,6 +48,7 @@ Partial Public Class FormUnitPricingRec
         If VarUPMultiClassType = 5 Then Exit Sub
         Dim myDrillHelp As New FormUnitPricingDrill(VarFundCode, VarValDate, VarLstValDate, "Transaction", GridViewCheckZeroAll.GetFocusedRowCellValue("Items"), VarUPMultiClassType, VarMCR, VarExchgRate, VarMCFCurrency, VarFundCode)
         myDrillHelp.ShowDialog()
+        myDrillHelp.Dispose()
         myDrillHelp = Nothing
     End Sub
 
@@ -58,6 +59,7 @@ Partial Public Class FormUnitPricingRec
         Try
             Dim myDrillHelp As New FormUnitPricingDrill(VarFundCode, VarValDate, VarLstValDate, "Receivables", "Receivables", VarUPMultiClassType, VarMCR, VarExchgRate, VarMCFCurrency, VarFundCode)
             myDrillHelp.ShowDialog()
+            myDrillHelp.Dispose()
             myDrillHelp = Nothing
         Catch ex As Exception
             ' The exception is rethrown only when the presentation policy says so.
@@ -68,6 +70,7 @@ Partial Public Class FormUnitPricingRec
     Private Sub BtnCalculator_Click(sender As Object, e As EventArgs)
         Dim frmCal As New FormSpcRebateFeeCalculator(VarFundCode, VarValDate)
         frmCal.ShowDialog()
+        frmCal.Dispose()
     End Sub
 
     Private Sub MemoEditRemarks_LostFocus(sender As Object, e As EventArgs) Handles MemoEditRemarks.LostFocus
@@ -229,6 +232,7 @@ Partial Public Class FormUnitPricingRec
             If GridViewCheckZero.GetFocusedRowCellValue("Items") = "C6 Check Valuation" Then
                 Dim myDrillHelp As New FormIncompleteValListting(VarFundCode, VarValDate, -1)
                 myDrillHelp.ShowDialog()
+                myDrillHelp.Dispose()
                 myDrillHelp = Nothing
             End If
         Catch ex As Exception
