@@ -378,9 +378,9 @@ Partial Public Class FormUnitPricingUnitInput
         i = 0
         Do While iRows > 0
             i = i + 1
-            ' Cells that are empty or whose text has zero length do not count toward the total.
+            ' Cells that are empty do not count toward the total, as with COUNTA.
             If v_ObjSheet.Range(v_sCol + CStr(i)).value IsNot Nothing Then
-                Dim sRow As String = v_ObjSheet.Range(v_sCol + CStr(i)).value.ToString
+                Dim sRow As String = v_ObjSheet.Range(v_sCol + CStr(i)).Formula.ToString
                 If Len(sRow) > 0 Then
                     iRows -= 1
                 End If
