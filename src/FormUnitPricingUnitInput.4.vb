@@ -175,6 +175,7 @@ Partial Public Class FormUnitPricingUnitInput
             ' only the date picker's date is preset.
             fm.Init(Me.DateEditValueDate.DateTime, "", "", Date.MinValue)
             fm.ShowDialog()
+            fm.Dispose()
 
             ' The grid is reloaded after the dialog closes, whatever the dialog's result, so any
             ' save made inside it is shown.
@@ -195,6 +196,7 @@ Partial Public Class FormUnitPricingUnitInput
             fm = New FormUnitPricingClassFundSwitch
             fm.Init(False, dtpSWValDate.EditValue, "", "", "")
             fm.ShowDialog()
+            fm.Dispose()
 
             FillGridSW(dtpSWValDate.EditValue)
 
@@ -259,8 +261,8 @@ Partial Public Class FormUnitPricingUnitInput
                     ' the setting is 'True', and on qValDate otherwise. All other methods always
                     ' match on qValDate. Quotes in the fund code and setting are doubled before
                     ' they go into the SQL text.
-                    chkdt = UtilityService.GetDynamicData("select * from boaaaupricingtrn where qFundCode='" + Replace(sFundCode, "'", "''") + "' and ((qValDate='" & xdate & "' And UnitCreationMethod <> 'A') " _
-                    & " or (Case When '" & Replace(tmp1CrMhtd, "'", "''") & "' = 'True' then LastValDate else qValDate End = '" & xdate & "' And UnitCreationMethod = 'A'))")
+                    chkdt = UtilityService.GetDynamicData("select * from boaaaupricingtrn where qFundCode='" + Replace(sFundCode, "'", "''") + "' and ((qValDate='" & Format(xdate, "yyyyMMdd") & "' And UnitCreationMethod <> 'A') " _
+                    & " or (Case When '" & Replace(tmp1CrMhtd, "'", "''") & "' = 'True' then LastValDate else qValDate End = '" & Format(xdate, "yyyyMMdd") & "' And UnitCreationMethod = 'A'))")
                     UPInputDataTable = UnitPricingService.GetUnitPricingInputTrnByFundValNSettleDate(sFundCode, CDate(xdate), CDate(vSettleDate)) 'CR-20170912-005
                     ' The closed-date check runs only when the input row was found, so a missing
                     ' row just refreshes the grid without any message.
@@ -313,14 +315,14 @@ Partial Public Class FormUnitPricingUnitInput
                         ' A switch touches two funds, so the delete is refused if either the
                         ' source fund or the destination fund is closed for that date. Both use
                         ' the same date-matching rule as a unit transaction delete.
-                        chkdt = UtilityService.GetDynamicData("select * from boaaaupricingtrn where qFundCode='" + Replace(sFrFund, "'", "''") + "' and ((qValDate='" & xDate & "' And UnitCreationMethod <> 'A') " _
-                                            & " or (Case When '" & Replace(tmp1CrMhtd, "'", "''") & "' = 'True' then LastValDate else qValDate End = '" & xDate & "' And UnitCreationMethod = 'A'))")
+                        chkdt = UtilityService.GetDynamicData("select * from boaaaupricingtrn where qFundCode='" + Replace(sFrFund, "'", "''") + "' and ((qValDate='" & Format(xDate, "yyyyMMdd") & "' And UnitCreationMethod <> 'A') " _
+                                            & " or (Case When '" & Replace(tmp1CrMhtd, "'", "''") & "' = 'True' then LastValDate else qValDate End = '" & Format(xDate, "yyyyMMdd") & "' And UnitCreationMethod = 'A'))")
                         If chkdt.Rows.Count > 0 AndAlso chkdt(0)("CloseFlag") = "T" Then
                             MessageBox.Show("Fund " + sFrFund + " for Date " + Format(chkdt(0).Item("qValDate"), "dd-MM-yyyy") + " ( Input Date - " + xDate + " ) already Closed. Unable to Delete!", MYLanguage.Hdr_Failed, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
-                        chkdt = UtilityService.GetDynamicData("select * from boaaaupricingtrn where qFundCode='" + Replace(sToFund, "'", "''") + "' and ((qValDate='" & xDate & "' And UnitCreationMethod <> 'A') " _
-                                            & " or (Case When '" & Replace(tmp1CrMhtd, "'", "''") & "' = 'True' then LastValDate else qValDate End = '" & xDate & "' And UnitCreationMethod = 'A'))")
+                        chkdt = UtilityService.GetDynamicData("select * from boaaaupricingtrn where qFundCode='" + Replace(sToFund, "'", "''") + "' and ((qValDate='" & Format(xDate, "yyyyMMdd") & "' And UnitCreationMethod <> 'A') " _
+                                            & " or (Case When '" & Replace(tmp1CrMhtd, "'", "''") & "' = 'True' then LastValDate else qValDate End = '" & Format(xDate, "yyyyMMdd") & "' And UnitCreationMethod = 'A'))")
                         If chkdt.Rows.Count > 0 AndAlso chkdt(0)("CloseFlag") = "T" Then
                             MessageBox.Show("Fund " + sToFund + " for Date " + Format(chkdt(0).Item("qValDate"), "dd-MM-yyyy") + " ( Input Date - " + xDate + " ) already Closed! Unable to Delete!", MYLanguage.Hdr_Failed, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
