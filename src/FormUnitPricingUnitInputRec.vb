@@ -63,7 +63,8 @@ Public Class FormUnitPricingUnitInputRec
                 Dim dr As Data.DataRow = dt.Rows(0)
                 iRound = dr("PubPriceRnding")
                 dBuyPrice = Decimal.Round(dr("BuyPrice"), iRound)
-
+            Else
+                Exit Sub
             End If
 
             If (sCtrlName = "CalcEditUnitsCreated" Or sCtrlName = "CalcEditDollarCreated") AndAlso
