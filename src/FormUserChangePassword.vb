@@ -119,17 +119,17 @@ Public Class FormUserChangePassword
                             FendarenServices.SettingService.Update_UserPasswordHst(dtUserPasswordHst)
                             FendarenServices.SettingService.Update_User(dtUser)
                             scope.Complete()
-
-                            MessageBox.Show(MYLanguage.Str_PasswordSuccessfullyChanged, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                            ' Set only after the transaction completes, so Get_Status is true only
-                            ' for a saved change.
-                            m_bSuceess = True
-                            Me.Close()
                         Catch ex As Exception
                             scope.Dispose()
                             Throw ex
                         End Try
                     End Using
+
+                    MessageBox.Show(MYLanguage.Str_PasswordSuccessfullyChanged, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    ' Set only after the transaction completes, so Get_Status is true only
+                    ' for a saved change.
+                    m_bSuceess = True
+                    Me.Close()
                 Else
                     MessageBox.Show(_strStatus, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
