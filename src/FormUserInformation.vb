@@ -371,6 +371,8 @@ Public Class FormUserInformation
                         scope.Complete()
                     Catch ex As Exception
                         scope.Dispose()
+                        If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+                        Return
                     End Try
                 End Using
 
