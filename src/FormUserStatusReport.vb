@@ -95,7 +95,7 @@ Public Class FormUserStatusReport
 
     Private Sub PrintableCom__CreateReportHeaderArea(ByVal sender As Object, ByVal e As CreateAreaEventArgs)
         Dim myImage As Image
-        Dim rect As RectangleF
+        Dim rect As New RectangleF(20, 20, 300, 50)
         Try
             e.Graph.StringFormat = New BrickStringFormat(StringAlignment.Center)
             e.Graph.Font = New Font("Tahoma", 11, FontStyle.Bold)
@@ -116,9 +116,9 @@ Public Class FormUserStatusReport
                 img = DirectCast(Dr("CompanyLogo"), Byte())
                 myImage = Image.FromStream(New MemoryStream(img))
 
-                ' The title box starts 20 units past the logo's pixel width, at y 20, and is 300
+                ' The title box starts 20 units past the logo's drawn width, at y 20, and is 300
                 ' by 50.
-                rect = New RectangleF(myImage.Size.Width + 20, 20, 300, 50)
+                rect = New RectangleF(CSng(50 / myImage.Size.Height * myImage.Size.Width) + 20, 20, 300, 50)
                 ' Scales the logo to 50 units tall and keeps its aspect ratio, e.g. a 200 x 100
                 ' image is drawn 100 x 50.
                 Dim newRect As New System.Drawing.RectangleF(New PointF(0.0!, 0.0!), New SizeF(CSng(50 / myImage.Size.Height * myImage.Size.Width), CSng(50 / myImage.Size.Height * myImage.Size.Height)))
