@@ -213,7 +213,7 @@ Partial Public Class FormVetoWizard
                 ' VF_Value takes free text; every other value column uses the calculator editor.
                 If e.Column.FieldName = "VF_Value" Then
                     e.Column.ColumnEdit = RepositoryItemTextEdit1
-                Else
+                ElseIf e.Column.FieldName = "VS_Value" Then
                     e.Column.ColumnEdit = RepositoryItemCalcEdit1
                 End If
 
