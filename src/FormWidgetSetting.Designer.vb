@@ -31,7 +31,7 @@ Partial Class FormWidgetSetting
         Me.ChkWidget.Location = New System.Drawing.Point(0, 0)
         Me.ChkWidget.Name = "ChkWidget"
         Me.ChkWidget.Size = New System.Drawing.Size(288, 301)
-        Me.ChkWidget.Sorted = True
+        Me.ChkWidget.Sorted = False
         Me.ChkWidget.TabIndex = 2
         '
         'btnSave
