@@ -67,7 +67,7 @@ Public Class FormWidgetSetting
                 .Columns("qWidgetType").Caption = "K"
                 Dim tmpl As String
                 For i = 0 To ChkWidget.CheckedItems.Count - 1
-                    For i1 As Integer = 0 To dtWType.Rows.Count - 1
+                    For i1 As Integer = 0 To ChkWidget.Items.Count - 1
                         ' Each checked text is matched against every item text, so duplicate
                         ' descriptions add one row per match.
                         tmpl = ChkWidget.Items(i1).ToString()
