@@ -176,16 +176,17 @@ Public Class FormYieldCurve
             PicHeader.Focus()
             If MessageBox.Show(MYLanguage.Str_ConfirmToSave, MYLanguage.Btn_Save, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 If Checkduplicate() Then
-                    For i = 0 To DTYieldCurve.Count - 1
-                        If DTYieldCurve(i).RowState <> DataRowState.Deleted Then
+                    Dim dtSave As RS_RadarDerivative.dsProRskPa.aaAAAYieldCurveHstDataTable = CType(DTYieldCurve.Copy(), RS_RadarDerivative.dsProRskPa.aaAAAYieldCurveHstDataTable)
+                    For i = 0 To dtSave.Count - 1
+                        If dtSave(i).RowState <> DataRowState.Deleted Then
                             ' Stored yields are fractions and the grid shows percentages, so this
                             ' reverses the ×100 from the search. For example, 3.5 on screen is
                             ' saved as 0.035. Deleted rows are skipped because reading a field of
                             ' a deleted DataRow throws.
-                            DTYieldCurve(i).Yield = DTYieldCurve(i).Yield / 100
+                            dtSave(i).Yield = dtSave(i).Yield / 100
                         End If
                     Next
-                    FendarenServices.RadarDerivativeService.UpdateaaAAAYieldCurveHst(DTYieldCurve)
+                    FendarenServices.RadarDerivativeService.UpdateaaAAAYieldCurveHst(dtSave)
                     gcYield.DataSource = Nothing
                     MessageBox.Show(MYLanguage.Str_ScriptListSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' After a successful save the grid, code and dates return to the business
