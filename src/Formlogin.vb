@@ -218,8 +218,8 @@ Public Class FormLogin
 
                 Dim datTransTime As DateTime = FendarenServices.SecurityService.GetServerTime
 
-                If Math.Abs(DateTime.Now.Subtract(datTransTime).Minutes) > 30 Then
-                    MessageBox.Show("Server time is " & Format(datTransTime, "h:mm:ss tt") & vbCrLf & "The Client time and Server time difference is " & Math.Abs(DateTime.Now.Subtract(datTransTime).Minutes) & " minutes, please update your client Date/Time", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                If Math.Abs(DateTime.Now.Subtract(datTransTime).TotalMinutes) > 30 Then
+                    MessageBox.Show("Server time is " & Format(datTransTime, "h:mm:ss tt") & vbCrLf & "The Client time and Server time difference is " & Math.Round(Math.Abs(DateTime.Now.Subtract(datTransTime).TotalMinutes)) & " minutes, please update your client Date/Time", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return
                 End If
 
@@ -338,14 +338,15 @@ Public Class FormLogin
             InitialService()
             Dim datTransTime As DateTime = FendarenServices.SecurityService.GetServerTime
 
-            If Math.Abs(DateTime.Now.Subtract(datTransTime).Minutes) > 30 Then
-                MessageBox.Show("Server time is " & Format(datTransTime, "h:mm:ss tt") & vbCrLf & "The Client time and Server time difference is " & Math.Abs(DateTime.Now.Subtract(datTransTime).Minutes) & " minutes, please update your client Date/Time", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Math.Abs(DateTime.Now.Subtract(datTransTime).TotalMinutes) > 30 Then
+                MessageBox.Show("Server time is " & Format(datTransTime, "h:mm:ss tt") & vbCrLf & "The Client time and Server time difference is " & Math.Round(Math.Abs(DateTime.Now.Subtract(datTransTime).TotalMinutes)) & " minutes, please update your client Date/Time", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
 
             If Debugger.IsAttached = False Then
                 If Not (currentVersion.ToString = FendarenServices.SecurityService.GetClientAppVersion()) Then
                     MessageBox.Show(MYLanguage.Str_SoftwareNotUpdate, MYLanguage.Str_ApplicationError, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Return
                 End If
             End If
 
@@ -362,10 +363,11 @@ Public Class FormLogin
 
             End If
             Dim dirSearcher As DirectorySearcher = New DirectorySearcher(dirEntry)
-            Dim strUserID As String = System.Environment.UserName
+            Dim strUserID As String = If(v_bSSO, System.Environment.UserName, Trim(TxtUsername.Text))
             dirSearcher.Filter = "(SAMAccountName=" & strUserID & ")"
 
-            For Each search As SearchResult In dirSearcher.FindAll
+            Using searchResults As SearchResultCollection = dirSearcher.FindAll
+            For Each search As SearchResult In searchResults
                 Dim bAddUser As Boolean = FendarenServices.SecurityService.ValidateOnePortfolioUser(strUserID, GetProperty(search, "mail"), GetProperty(search, "givenName"), GetProperty(search, "sn"))
                 If bAddUser Then
                     If strRoleSource.ToUpper = "DOMAIN GROUP" Then
@@ -388,6 +390,9 @@ Public Class FormLogin
                     End If
                 End If
             Next
+            End Using
+            dirSearcher.Dispose()
+            dirEntry.Dispose()
 
             FendarenServices.SetServicesUserPass(strUserID, strUserID)
             Dim objUserDs As New FendarenServiceRef.RS_Setting.dsClSecurity._UserDataTable
