@@ -21,7 +21,7 @@ Public Class FrmCashBreachManagement
 
     ''' <summary>
     ''' Shows itself modally, so the caller resumes only after the dialog closes. The grid is bound
-    ''' to rows returned by Select, so approvals and notes edited here are written into BreachDT's
+    ''' to a filtered view of BreachDT, so approvals and notes edited here are written into BreachDT's
     ''' own rows.
     ''' </summary>
     Public Sub New(ByRef BreachDT As BreachDTDataTable, v_Edit As Boolean)
@@ -34,7 +34,7 @@ Public Class FrmCashBreachManagement
         GridControl1.RepositoryItems.Add(cmbFund)
 
         ' Only rows with Breach set to True are listed.
-        GridControl1.DataSource = BreachDT.Select("Breach=True")
+        GridControl1.DataSource = New DataView(BreachDT, "Breach=True", "", DataViewRowState.CurrentRows)
 
         EditMode = v_Edit
 
@@ -54,7 +54,7 @@ Public Class FrmCashBreachManagement
         GridView1.UpdateCurrentRow()
         ' Closing is cancelled while any approved row has empty or null Notes.
         For i As Integer = 0 To GridView1.RowCount - 1
-            If GridView1.GetRowCellValue(i, "Approved") = True And String.IsNullOrEmpty(GridView1.GetRowCellValue(i, "Notes")) Then
+            If GridView1.GetRowCellValue(i, "Approved") = True And String.IsNullOrEmpty(Convert.ToString(GridView1.GetRowCellValue(i, "Notes"))) Then
                 MsgBox(StrMsgApproveBreachRemark)
                 e.Cancel = True
             End If
@@ -104,11 +104,12 @@ Public Class FrmCashBreachManagement
                     End If
                 Next
 
-                Dim BrchDet As New FormBreachDetails
+                Using BrchDet As New FormBreachDetails
 
-                BrchDet.SetDataTable(dtFundCash, "CSH", "", "", "", 0)
+                    BrchDet.SetDataTable(dtFundCash, "CSH", "", "", "", 0)
 
-                BrchDet.ShowDialog()
+                    BrchDet.ShowDialog()
+                End Using
 
             End If
         Catch ex As Exception
