@@ -74,7 +74,7 @@ Module MainMdl
                 Application.Exit()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(MYLanguage.Str_Error & vbCrLf & ex.Message, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
