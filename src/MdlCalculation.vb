@@ -17,13 +17,13 @@ Module MdlCalculation
 
         Dim oXL As New Microsoft.Office.Interop.Excel.Application
 
-        ' Dates go in as dd-MMM-yyyy text, and numbers are joined in the current culture's format,
-        ' so the formula parses only where "." is the decimal separator. With Coupon 0.05, Price
+        ' Dates go in as dd-MMM-yyyy text, and numbers are joined in the invariant culture's format,
+        ' so the formula uses "." as the decimal separator under any locale. With Coupon 0.05, Price
         ' 98.5, Freq 2 and Basis 0, it ends ",0.05,98.5,100,2,0)".
         Return oXL.Evaluate("=Yield(""" & Format(Valuedate, "dd-MMM-yyyy").ToString _
                             & """,""" & Format(MaturityDate, "dd-MMM-yyyy").ToString _
-                            & """," & Coupon _
-                            & "," & Price _
+                            & """," & Coupon.ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                            & "," & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) _
                             & ",100," & Freq & "," & Basis & ")")
 
     End Function
