@@ -54,10 +54,10 @@ Partial Module ModClientUtility
         Dim dDec As Double = 0
         Dim iDec As Integer
 
-        ' Only a count other than 2 builds a decimal part. For example, 3 gives 10^3 = 1000, and
-        ' dropping the leading "1" gives ".000". A count of 0 or less gives 1 or less here, so no
-        ' decimals are added. Counts above 9 overflow CInt.
-        If v_iNoDec <> 2 Then
+        ' Only a count above 0 builds a decimal part. For example, 3 gives 10^3 = 1000, and
+        ' dropping the leading "1" gives ".000". A count of 0 or less adds no decimals. Counts
+        ' above 9 overflow CInt.
+        If v_iNoDec > 0 Then
             dDec = (10 ^ v_iNoDec)
             If dDec > 1 Then
                 strDec = "."
@@ -95,7 +95,11 @@ Partial Module ModClientUtility
                     szOutPut = szOutPut & ov_sMark & v_DT(i)(v_sColName) & ov_sMark
                     If i <> v_DT.Rows.Count - 1 Then szOutPut = szOutPut & ","
                 ElseIf i = v_DT.Rows.Count - 1 Then
-                    szOutPut = ov_sMark & ov_sMark
+                    If szOutPut = "" Then
+                        szOutPut = ov_sMark & ov_sMark
+                    Else
+                        szOutPut = szOutPut.Substring(0, szOutPut.Length - 1)
+                    End If
                 End If
             Next
             Return szOutPut
@@ -152,6 +156,7 @@ Partial Module ModClientUtility
 
     End Function
     Friend Sub ViewReport(ByVal Parameter As String, v_sPath As String, v_Controls As Control.ControlCollection)
+        Dim v_CRRepDoc As ReportDocument = Nothing
         Try
             Dim s_Parameter() As String = Parameter.Split(";")
             Dim sValue As String
@@ -161,7 +166,7 @@ Partial Module ModClientUtility
             Dim sDatabase As String = ""
             Dim v_Report As UCRRReportPreview = New UCRRReportPreview
             Dim v_ConnectionInfo As ConnectionInfo = New ConnectionInfo()
-            Dim v_CRRepDoc As ReportDocument = New ReportDocument()
+            v_CRRepDoc = New ReportDocument()
             Dim v_crvCR As CrystalReportViewer = New CrystalReportViewer With {
                 .ActiveViewIndex = 0,
                 .BorderStyle = BorderStyle.FixedSingle,
@@ -205,6 +210,10 @@ Partial Module ModClientUtility
             ' Errors are only shown, never rethrown, and the viewer is added only when every step
             ' succeeded.
             MessageBox.Show(ex.Message, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If v_CRRepDoc IsNot Nothing Then
+                v_CRRepDoc.Close()
+                v_CRRepDoc.Dispose()
+            End If
         End Try
     End Sub
     Friend Function ConvertAllObj(v_sObjParam As SqlParameter) As String
