@@ -358,7 +358,7 @@ Partial Module ModClientUtility
         Dim ChartImage As Image = Nothing
         Using ChartMemoryStream As New MemoryStream
             Chart.ExportToImage(ChartMemoryStream, Format)
-            ChartImage = Image.FromStream(ChartMemoryStream)
+            ChartImage = Image.FromStream(New MemoryStream(ChartMemoryStream.ToArray()))
         End Using
         Return ChartImage
     End Function
@@ -384,7 +384,7 @@ Partial Module ModClientUtility
     Public Sub DownloadExcelFileFromServerFolder(ByVal v_sFile As String)
         Try
             Dim local As String = getLocalReportDirectory()
-            Dim downloadStream As Stream = FendarenServices.UtilityService.DownloadFile("ExcelReport", v_sFile)
+            Using downloadStream As Stream = FendarenServices.UtilityService.DownloadFile("ExcelReport", v_sFile)
 
             If File.Exists(Path.Combine(local, v_sFile)) Then
                 ' Clearing the attributes lets a read-only copy be deleted, and the delete is
@@ -403,6 +403,7 @@ Partial Module ModClientUtility
                     writeStream.Write(buffer, 0, bytesRead)
                 Loop
                 writeStream.Close()
+            End Using
             End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
