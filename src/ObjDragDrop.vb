@@ -77,12 +77,9 @@ Public Class ObjDragDrop
         '' Remove the item from the source.
         '' (Detect if we are moving within the same list.) 
         If drop_target Is drag_source Then
-            ' Within one list the text now appears twice, and FindStringExact returns the first
-            ' match.
-            Dim from_index As Integer = drag_source.FindStringExact(txt)
-            ' If the first match is the copy just inserted, search again after it to find the
-            ' original.
-            If from_index = index Then from_index = drag_source.FindStringExact(txt, from_index)
+            ' Within one list the text now appears twice, so find the first exact, case-sensitive
+            ' match that is not the copy just inserted.
+            Dim from_index As Integer = FindOriginal(drag_source, txt, index)
             drag_source.Items.RemoveAt(from_index)
             Exit Sub
         Else
@@ -90,6 +87,14 @@ Public Class ObjDragDrop
         End If
 
     End Sub
+
+    '' Returns the first item whose text matches txt exactly (case-sensitive), skipping one index.
+    Private Function FindOriginal(ByVal lst As ListBox, ByVal txt As String, ByVal skip As Integer) As Integer
+        For i As Integer = 0 To lst.Items.Count - 1
+            If i <> skip AndAlso String.Equals(lst.GetItemText(lst.Items(i)), txt, StringComparison.Ordinal) Then Return i
+        Next
+        Return -1
+    End Function
     Private Sub MouseDown(ByVal sender As Object, _
         ByVal e As System.Windows.Forms.MouseEventArgs)
 
