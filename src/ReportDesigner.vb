@@ -31,10 +31,14 @@ Public Class ReportDesigner
                 End If
                 Save()
                 ' Marks the command handled so the designer's own file save does not run. If Save
-                ' throws, the exception is swallowed and handled stays False.
+                ' throws, the exception goes to the presentation policy and the command stays handled.
                 handled = True
 
             Catch ex As Exception
+                handled = True
+                If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
+                    Throw
+                End If
             End Try
         End Sub
 
@@ -70,6 +74,7 @@ Public Class ReportDesigner
             ' preview keep working after a save.
             Host.Container.Add(dsClient)
             report.DataSource = dsClient
+            report.DataMember = dataSourceName
             report = Nothing
             ' Marks the report unmodified so the designer does not prompt to save again on close.
             Panel.ReportState = DevExpress.XtraReports.UserDesigner.ReportState.Saved
@@ -114,6 +119,7 @@ Public Class ReportDesigner
 
         ' Blocks until the designer closes.
         designerToolStripForm.ShowDialog()
+        designerToolStripForm.Dispose()
 
     End Sub
 
