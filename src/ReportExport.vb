@@ -20,6 +20,9 @@ Public Class ReportExport
             Case "EXCEL"
                 ObjExpOpts.ExportFormatType = CrystalDecisions.Shared.ExportFormatType.Excel
                 sRptLocation = v_sRptPath & "\" & v_sReqID & ".xls"
+                If ov_ExcelFormatOptions IsNot Nothing Then
+                    ObjExpOpts.ExportFormatOptions = ov_ExcelFormatOptions
+                End If
             Case "CSV"
                 ObjExpOpts.ExportFormatType = CrystalDecisions.Shared.ExportFormatType.CharacterSeparatedValues
                 sRptLocation = v_sRptPath & "\" & v_sReqID & ".csv"
