@@ -40,7 +40,7 @@ Public Class RptStandardSetting
                 Return SecurityManager.CurrentUser.U_ID
             Case "GETCOMPANYNAME", "GETCOID", "GETCOMPANYID"
                 Return g_CurrentCompanyID
-            Case "CHKBIZDT", "CHKMTHEND(THISBIZDT)", "CHKMTHEND(LASTMTH)"
+            Case "CHKBIZDT", "CHKBIZDT(LASTBIZDT)", "CHKMTHEND(THISBIZDT)", "CHKMTHEND(LASTMTH)", "CHKDFSTARTDT", "CHKDFENDDT"
                 Return GetDateDefaultVal(v_sSetting)
         End Select
         Return Nothing
@@ -112,8 +112,10 @@ Public Class RptStandardSetting
             End If
 
             Select Case r_arParam(i).SqlDbType
-                Case SqlDbType.Int, SqlDbType.Bit, SqlDbType.BigInt
+                Case SqlDbType.Int, SqlDbType.Bit
                     r_arParam(i).Value = CInt(IIf(IsNothing(v_sValue), 0, v_sValue))
+                Case SqlDbType.BigInt
+                    r_arParam(i).Value = CLng(IIf(IsNothing(v_sValue), 0, v_sValue))
                 Case SqlDbType.Money
                     r_arParam(i).Value = CDbl(IIf(IsNothing(v_sValue), 0, v_sValue))
                 Case SqlDbType.Decimal, SqlDbType.Float
@@ -283,6 +285,8 @@ Public Class RptStandardSetting
                                 End With
                                 oSubSearch.owner = oSubSearch
                                 oSubSearch.Init(New FendarenLookUpEdit() {DirectCast(objEdit(i), FendarenLookUpEdit)})
+                            Else
+                                objEdit(i) = New TextEdit With {.Name = sParam, .EditValue = sDefVal}
                             End If
                         End If
                 End Select
@@ -389,9 +393,11 @@ Public Class RptStandardSetting
                            Optional ByVal ov_arFillObj() As Object = Nothing) As String
         Dim sSql As String = v_DT_Proc(0).vaExternalLink
         Dim sName As String = ""
-        For i As Integer = 0 To ov_arSQLParam.Length - 1
-            sName = ov_arSQLParam(i).ParameterName
-            sSql = sSql.Replace(sName, "'" & Replace("" & ov_arSQLParam(i).Value, "'", "''") & "'")
+        Dim arOrder() As SqlParameter = CType(ov_arSQLParam.Clone(), SqlParameter())
+        Array.Sort(arOrder, Function(a As SqlParameter, b As SqlParameter) b.ParameterName.Length.CompareTo(a.ParameterName.Length))
+        For i As Integer = 0 To arOrder.Length - 1
+            sName = arOrder(i).ParameterName
+            sSql = sSql.Replace(sName, "'" & Replace("" & arOrder(i).Value, "'", "''") & "'")
         Next
 
         If ov_bLoadSelected Then
@@ -405,7 +411,9 @@ Public Class RptStandardSetting
             End If
             sSql = "Select " & sSel & " From (" & sSql & ") As TempTable "
         ElseIf ov_iRecNo > -1 Then
-            sSql = sSql.Replace("Select", "Select Top(" & ov_iRecNo & ")")
+            sSql = New System.Text.RegularExpressions.Regex("\bSelect\b", System.Text.RegularExpressions.RegexOptions.IgnoreCase).Replace(sSql, "Select Top(" & ov_iRecNo & ")", 1)
+            sSql = "Select * From (" & sSql & ") As TempTable "
+        Else
             sSql = "Select * From (" & sSql & ") As TempTable "
         End If
         sSql = sSql & " Where 0=0 "
@@ -431,7 +439,8 @@ Public Class RptStandardSetting
             sNewFilter = sNewFilter & sTemp
         Next
         For Each objValueParam As DevExpress.XtraReports.Parameters.Parameter In v_Report.Parameters
-            objValueParam.Value = v_arObj(iCount).EditValue
+            If Not IsNothing(v_arObj) Then objValueParam.Value = v_arObj(iCount).EditValue
+            iCount += 1
             sNewFilter = sNewFilter.Replace("?" & objValueParam.Name, "'" & Replace("" & objValueParam.Value, "'", "''") & "' ")
         Next
         If Len(sNewFilter) > 0 Then
