@@ -105,6 +105,7 @@ Public Class SDFGrid
                 ' values.
                 newwiz.Init(DTWizard, DTFields, AutoWizard.UserID, "")
                 newwiz.ShowDialog()
+                newwiz.Dispose()
                 FillGrid()
             End If
         Catch ex As Exception
@@ -312,6 +313,7 @@ Public Class SDFGrid
                     srow = GridBand1.View.FocusedRowHandle()
                     details.Init(DTWizard, DTFields, AutoWizard.UserID, itemcode)
                     details.ShowDialog()
+                    details.Dispose()
                     FillGrid()
                     GridBand1.View.FocusedRowHandle() = srow
                 End If
@@ -331,15 +333,16 @@ Public Class SDFGrid
                 Dim wirtingitem() As String = DTWizard.Item(0).AW_PrimaryKey.Split(",")
                 Dim i As Integer
                 Dim itemcode As String = ""
+                ' itemcodes(i) holds the value of key column wirtingitem(i), so both arrays keep
+                ' the same order.
+                Dim itemcodes(wirtingitem.Length - 1) As String
                 For i = 0 To wirtingitem.Length - 1
                     If itemcode <> "" Then itemcode &= ","
                     ' ToString turns a DBNull key value into an empty string, unlike CStr in the
                     ' edit path.
-                    itemcode &= GridBand1.View.GetDataRow(GridBand1.View.FocusedRowHandle).Item(wirtingitem(i)).ToString
+                    itemcodes(i) = GridBand1.View.GetDataRow(GridBand1.View.FocusedRowHandle).Item(wirtingitem(i)).ToString
+                    itemcode &= itemcodes(i)
                 Next
-                ' Splitting again pairs itemcodes(i) with key column wirtingitem(i) by position,
-                ' so both arrays must keep the same order.
-                Dim itemcodes() As String = itemcode.Split(",")
                 If MessageBox.Show(MYLanguage.Str_DeleteRequest & itemcode & "?", MYLanguage.Btn_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     ' Every key column is ANDed and every value is quoted as text through GetStr,
                     ' whatever the column type. For example, the key above gives "Delete from T
