@@ -39,6 +39,7 @@ Public Class UCBNDRatingAgencyList
 
             Dim frmBNDRatingAgency As New FormBNDRatingAgency()
             frmBNDRatingAgency.ShowDialog()
+            frmBNDRatingAgency.Dispose()
 
             ' The grid is reloaded however the dialog was closed.
             FillGrid()
@@ -56,6 +57,7 @@ Public Class UCBNDRatingAgencyList
                 frmBNDRatingAgency.SetAgency(CStr(GridUC1._GridView.GetFocusedRowCellValue("Agency")))
                 frmBNDRatingAgency.SetRank(CDbl(GridUC1._GridView.GetFocusedRowCellValue("qRank")))
                 frmBNDRatingAgency.ShowDialog()
+                frmBNDRatingAgency.Dispose()
                 FillGrid()
             End If
         Catch ex As Exception
@@ -65,7 +67,7 @@ Public Class UCBNDRatingAgencyList
 
     Private Sub GridUC1__DeleteRecord() Handles GridUC1._DeleteRecord
         Try
-            If MessageBox.Show("Confirm Delete BND Rating?", MYLanguage.Hdr_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If GridUC1._GridView.FocusedRowHandle >= 0 AndAlso MessageBox.Show("Confirm Delete BND Rating?", MYLanguage.Hdr_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 SDFBondService.DeleteBNDRatingByAgencyRank(CStr(GridUC1._GridView.GetFocusedRowCellValue("Agency")), CDbl(GridUC1._GridView.GetFocusedRowCellValue("qRank")))
                 MessageBox.Show(MYLanguage.Str_SuccessfullyDeleted, MYLanguage.Str_DeleteDone, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 FillGrid()
