@@ -49,6 +49,7 @@ Public Class UCBankAcc
 
             With frmBA
                 .ShowDialog()
+                .Dispose()
 
             End With
 
@@ -98,6 +99,7 @@ Public Class UCBankAcc
 
             With frmBA
                 .ShowDialog()
+                .Dispose()
             End With
 
 
