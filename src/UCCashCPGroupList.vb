@@ -98,6 +98,7 @@ Public Class UCCashCPGroupList
                             aTransScope.Complete()
                         Catch ex As Exception
                             aTransScope.Dispose()
+                            Throw
                         End Try
                     End Using
 
