@@ -38,6 +38,7 @@ Public Class UCCurrencyPairList
     End Sub
 
     Private Sub GridUC1__DeleteRecord() Handles GridUC1._DeleteRecord
+        If GridUC1._GridView.FocusedRowHandle < 0 Then Exit Sub
         Try
             If MessageBox.Show("Confirm Delete Currency Pair?", MYLanguage.Hdr_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 FendarenServices.SDFRateRefService.DeleteCurrencyPairSdf(CStr(GridUC1._GridView.GetFocusedRowCellValue("qCurrencyPair")))
