@@ -71,6 +71,7 @@ Public Class UCEQTBrokerList
             oScreen.ChkAllFund.Enabled = True
             ' The grid is reloaded however the dialog closes, saved or cancelled.
             oScreen.ShowDialog()
+            oScreen.Dispose()
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -94,6 +95,7 @@ Public Class UCEQTBrokerList
                 oScreen.SetFundCode(gvEQTBrokerList.GetFocusedRowCellValue("qFundCode"))
                 oScreen.SetExchangeCode(gvEQTBrokerList.GetFocusedRowCellValue("qExchgCode"))
                 oScreen.ShowDialog()
+                oScreen.Dispose()
                 FillGrid()
             End If
         Catch ex As Exception
@@ -117,6 +119,7 @@ Public Class UCEQTBrokerList
                     oScreen.SetFundCode(gvEQTBrokerList.GetRowCellValue(SelectedRowsArray(0), "qFundCode"))
                     oScreen.SetExchangeCode(gvEQTBrokerList.GetRowCellValue(SelectedRowsArray(0), "qExchgCode"))
                     oScreen.ShowDialog()
+                    oScreen.Dispose()
                     FillGrid()
                 Else
                     MessageBox.Show("Error. Please focus on one row to edit.")
