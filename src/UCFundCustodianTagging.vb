@@ -93,6 +93,7 @@ Public Class UCFundCustodianTagging
 
     Private Sub GridUC1__DeleteRecord() Handles GridUC1._DeleteRecord
         Try
+            If GridUC1._GridView.FocusedRowHandle < 0 Then Exit Sub
 
             If MessageBox.Show("Confirm Delete Fund Custodian Tagging Details?", MYLanguage.Hdr_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                 Call FendarenServices.SDFCPService.DeleteFundCustodianTagging(GridUC1._GridView.GetFocusedRowCellValue("qFundCode"), GridUC1._GridView.GetFocusedRowCellValue("qProductType"))
@@ -143,9 +144,9 @@ Public Class UCFundCustodianTagging
                 Exit Sub
             End If
 
-            Dim Workbook As New DevExpress.Spreadsheet.Workbook
+            Using Workbook As New DevExpress.Spreadsheet.Workbook
 
-            Dim openFileDialog1 As New OpenFileDialog
+            Using openFileDialog1 As New OpenFileDialog
             Dim workbookPath As String
 
             ' Cancelling leaves FileName empty, so nothing is read; the grid is still refreshed at
@@ -179,8 +180,8 @@ Public Class UCFundCustodianTagging
 
                     firstRow = 1
                     ' Item indices are zero-based: index 0 is the header, firstRow 1 is sheet row
-                    ' 2, and j = 2 starts the scan at sheet row 3.
-                    j = 2
+                    ' 2, and j = firstRow starts the scan at sheet row 2.
+                    j = firstRow
 
                     'if first cell is empty means end of row
                     Do While .Worksheets.ActiveWorksheet.Columns("A").Item(j).DisplayText.Trim.ToString() <> ""    'lastrow = last row number
@@ -331,8 +332,8 @@ Public Class UCFundCustodianTagging
                         Exit Sub
                     End If
 
-                    ' Rows are compared only with saved taggings; a pair repeated within the file
-                    ' is not compared with its twin at this step.
+                    ' Rows are compared with saved taggings and with the rows already taken from
+                    ' the file.
                     For i = 0 To itemTable.Rows.Count - 1
 
                         Dim dt_CheckExist As New RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
@@ -342,6 +343,9 @@ Public Class UCFundCustodianTagging
                             DevExpress.XtraEditors.XtraMessageBox.Show("Fund and Custodian Tagging exist. Fund Code: " & itemTable(i)("qFundCode") & ". Product Type: " & itemTable(i)("qProductType") & ".")
                             ' An existing pair on any row stops the upload before the save call,
                             ' so earlier rows in the file are not saved either.
+                            Exit Sub
+                        ElseIf dsu.Select("qFundCode = '" & Replace(itemTable(i)("qFundCode").ToString, "'", "''") & "' and qProductType = '" & Replace(itemTable(i)("qProductType").ToString, "'", "''") & "'").Length > 0 Then
+                            DevExpress.XtraEditors.XtraMessageBox.Show("Fund and Custodian Tagging repeated in file. Fund Code: " & itemTable(i)("qFundCode") & ". Product Type: " & itemTable(i)("qProductType") & ".")
                             Exit Sub
                         Else
                             Dim doFundCustodianTagging As RS_SDFCP.dsSDFCP.aaAAAFundCustodianTaggingSdfRow
@@ -368,6 +372,8 @@ Public Class UCFundCustodianTagging
                 End With
 
             End If
+            End Using
+            End Using
 
             ' Exit Sub paths skip this refresh, but a cancelled file dialog does not.
             FillGrid()
