@@ -42,6 +42,7 @@ Public Class UCFundList
             If rowhandle >= 0 Then Me.GridUC1._GridView.FocusedRowHandle = rowhandle
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             ' Throw runs only when the policy asks for a rethrow; otherwise the error is handled
             ' by the policy alone.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -83,26 +84,33 @@ Public Class UCFundList
                 If frmEntry.CallLimitWiz Then
                     Dim oFrm As New FormLimitWizard
                     oFrm.ShowDialog()
+                    oFrm.Dispose()
                 End If
                 If frmEntry.CallVetoWiz Then
                     Dim oFrm As New FormVetoWizard
                     oFrm.init()
                     oFrm.ShowDialog()
+                    oFrm.Dispose()
                 End If
                 If frmEntry.CallRptAttWiz Then
                     Dim oFrm As New FormReportAttributeWizard
                     oFrm.ShowDialog()
+                    oFrm.Dispose()
                 End If
                 If frmEntry.CallFundGrpWiz Then
                     Dim oFrm As New FormFundGroupWizard
                     oFrm.ShowDialog()
+                    oFrm.Dispose()
                 End If
                 ' A null or empty fee setting means no accrual fee dialog is shown.
                 If Not String.IsNullOrEmpty(frmEntry.CallFeeSetting) Then
                     Dim oFrm As New FormFundAccrualFee(frmEntry.CallFeeSetting, True)
                     oFrm.ShowDialog()
+                    oFrm.Dispose()
                 End If
+                frmEntry.Dispose()
 
+                Me.FillGrid()
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -131,24 +139,30 @@ Public Class UCFundList
             If frmEntry.CallLimitWiz Then
                 Dim oFrm As New FormLimitWizard
                 oFrm.ShowDialog()
+                oFrm.Dispose()
             End If
             If frmEntry.CallVetoWiz Then
                 Dim oFrm As New FormVetoWizard
                 oFrm.init()
                 oFrm.ShowDialog()
+                oFrm.Dispose()
             End If
             If frmEntry.CallRptAttWiz Then
                 Dim oFrm As New FormReportAttributeWizard
                 oFrm.ShowDialog()
+                oFrm.Dispose()
             End If
             If frmEntry.CallFundGrpWiz Then
                 Dim oFrm As New FormFundGroupWizard
                 oFrm.ShowDialog()
+                oFrm.Dispose()
             End If
             If Not String.IsNullOrEmpty(frmEntry.CallFeeSetting) Then
                 Dim oFrm As New FormFundAccrualFee(frmEntry.CallFeeSetting, True)
                 oFrm.ShowDialog()
+                oFrm.Dispose()
             End If
+            frmEntry.Dispose()
 
             ' The grid is refreshed even if the wizards were cancelled.
             Me.FillGrid()
