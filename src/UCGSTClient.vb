@@ -53,13 +53,16 @@ Public Class UCGSTClient
                         R.Delete()
                     Next
                     ' Complete runs only if the update succeeds; otherwise the scope ends
-                    ' uncompleted and rolls back, and the grid is reloaded either way.
+                    ' uncompleted and rolls back, and the grid is reloaded unless the failure is rethrown.
                     Using ts As TransactionScope = New TransactionScope()
                         Try
                             FendarenServiceRef.FendarenServices.RadarPortFolioService.UpdateGSTClient(_DT)
                             ts.Complete()
                         Catch ex As Exception
                             ts.Dispose()
+                            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                                Throw
+                            End If
                         End Try
                     End Using
                     FillGrid()
@@ -75,10 +78,11 @@ Public Class UCGSTClient
     Private Sub GridUC1__EditRecord() Handles GridUC1._EditRecord
         Try
             If GridUC1._GridView.FocusedRowHandle >= 0 Then
-                Dim f As New FormGSTclientEdit(GridUC1._GridView.GetFocusedRowCellValue("qClientCode").ToString)
-                ' ShowDialog blocks, so the reload runs after the dialog closes, whether or not
-                ' anything was saved.
-                f.ShowDialog()
+                Using f As New FormGSTclientEdit(GridUC1._GridView.GetFocusedRowCellValue("qClientCode").ToString)
+                    ' ShowDialog blocks, so the reload runs after the dialog closes, whether or not
+                    ' anything was saved.
+                    f.ShowDialog()
+                End Using
                 FillGrid()
             End If
         Catch ex As Exception
@@ -101,8 +105,9 @@ Public Class UCGSTClient
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
             ' An empty client code opens the dialog for a new client.
-            Dim f As New FormGSTclientEdit("")
-            f.ShowDialog()
+            Using f As New FormGSTclientEdit("")
+                f.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
