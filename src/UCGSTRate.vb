@@ -53,13 +53,16 @@ Public Class UCGSTRate
                         R.Delete()
                     Next
                     ' Complete runs only if the update succeeds; otherwise the scope ends
-                    ' uncompleted and rolls back, and the grid is reloaded either way.
+                    ' uncompleted and rolls back, and the grid is reloaded unless the policy rethrows.
                     Using ts As TransactionScope = New TransactionScope()
                         Try
                             FendarenServiceRef.FendarenServices.RadarPortFolioService.UpdateGSTRate(_DT)
                             ts.Complete()
                         Catch ex As Exception
                             ts.Dispose()
+                            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                                Throw
+                            End If
                         End Try
                     End Using
                     FillGrid()
@@ -77,10 +80,11 @@ Public Class UCGSTRate
             If GridUC1._GridView.FocusedRowHandle >= 0 Then
                 ' Country and date are passed as text; a new rate passes two empty strings
                 ' instead.
-                Dim f As New FormGSTEdit(GridUC1._GridView.GetFocusedRowCellValue("Country").ToString, GridUC1._GridView.GetFocusedRowCellValue("EffectiveDate").ToString)
-                ' ShowDialog blocks, so the reload runs after the dialog closes, whether or not
-                ' anything was saved.
-                f.ShowDialog()
+                Using f As New FormGSTEdit(GridUC1._GridView.GetFocusedRowCellValue("Country").ToString, GridUC1._GridView.GetFocusedRowCellValue("EffectiveDate").ToString)
+                    ' ShowDialog blocks, so the reload runs after the dialog closes, whether or not
+                    ' anything was saved.
+                    f.ShowDialog()
+                End Using
                 FillGrid()
             End If
         Catch ex As Exception
@@ -102,8 +106,9 @@ Public Class UCGSTRate
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim f As New FormGSTEdit("", "")
-            f.ShowDialog()
+            Using f As New FormGSTEdit("", "")
+                f.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
