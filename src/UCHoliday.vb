@@ -129,6 +129,9 @@ Public Class UCHoliday
         Try
             Me.Cursor = Cursors.WaitCursor
 
+            DisposePanelControls(PnlDay)
+            DisposePanelControls(PnlLeft)
+            DisposePanelControls(PnlTop)
             PnlDay.Controls.Clear()
             PnlLeft.Controls.Clear()
             PnlTop.Controls.Clear()
@@ -205,6 +208,15 @@ Public Class UCHoliday
                 Throw
             End If
         End Try
+    End Sub
+
+    Private Sub DisposePanelControls(ByVal Pnl As Control)
+        For k As Integer = Pnl.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = Pnl.Controls(k)
+            Dim fnt As Drawing.Font = If(TypeOf c Is Label, c.Font, Nothing)
+            c.Dispose()
+            If fnt IsNot Nothing Then fnt.Dispose()
+        Next
     End Sub
 
     Private Sub LoadGridData()
@@ -383,7 +395,7 @@ Public Class UCHoliday
         End Try
     End Sub
 
-    Private Sub CmbState_EditValueChanged(sender As Object, e As EventArgs) Handles CmbState.EditValueChanged
+    Private Sub CmbState_EditValueChanged(sender As Object, e As EventArgs) Handles CmbState.EditValueChanged, CmbCountryID.EditValueChanged
         PnlDay.Enabled = False
     End Sub
 
@@ -399,9 +411,9 @@ Public Class UCHoliday
             ' 4 and pos2 = 6, so Month = Substring(4, 1) = "3" and Day = Substring(6, 2) = "15".
             Dim Month As Integer = Pic.Name.Substring(pos, pos2 - pos - 1)
             Dim Day As Integer = Pic.Name.Substring(pos2, Len(Pic.Name) - pos2)
-            ' The year is read at click time. Changing the year or state disables PnlDay until
-            ' Load rebuilds the grid, which keeps the clicked date in the year the grid was drawn
-            ' for.
+            ' The year is read at click time. Changing the year, country or state disables PnlDay
+            ' until Load rebuilds the grid, which keeps the clicked date in the year the grid was
+            ' drawn for.
             Dim dt As New DateTime(Convert.ToInt32(NumYear.Value), Month, Day)
             If e.Button = Windows.Forms.MouseButtons.Left Then
                 If BtnPublic.Checked Then
@@ -458,7 +470,7 @@ Public Class UCHoliday
     Private Sub BtnUpdHoli_Click(sender As Object, e As EventArgs) Handles btnUpdHoli.Click
         Try
             Dim filePath As String
-            Dim workbook As New Workbook()
+            Using workbook As New Workbook()
             Dim openFileDialog As New OpenFileDialog()
             openFileDialog.Filter = "Excel Files|*.xls;*.xlsx;*.xlsm"
             If openFileDialog.ShowDialog() = DialogResult.OK Then
@@ -506,6 +518,7 @@ Public Class UCHoliday
             Else
                 MessageBox.Show("Upload cancelled.")
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show("An error occurred: " & ex.Message)
         End Try
@@ -527,13 +540,13 @@ Public Class UCHoliday
                 Dim endDate As New DateTime(year, 12, 31)
                 Dim currentDate As DateTime = startDate
 
-                ' Deletes one day at a time, 365 or 366 service calls. A failure on any day is
-                ' swallowed, so days without a holiday don't stop the loop. The success message
-                ' appears whatever the individual calls did. Common holidays are untouched.
+                ' Deletes one day at a time, 365 or 366 service calls. A service fault on any day
+                ' is swallowed, so days without a holiday don't stop the loop. Other errors end the
+                ' loop before the success message. Common holidays are untouched.
                 While currentDate <= endDate
                     Try
                         FendarenServices.SDFCommonService.DeletePublicHoliday(country, state, currentDate)
-                    Catch
+                    Catch ex As ServiceModel.FaultException
 
                     End Try
                     currentDate = currentDate.AddDays(1)
