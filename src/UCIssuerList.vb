@@ -49,10 +49,10 @@ Public Class UCIssuerList
                 Dim V As New FormIssuerGroupCode
                 ' These field names must match those requested in FillGrid, or the dialog receives
                 ' empty values.
-                Dim IssuerCode As String = CStr(GridUC1._GridView.GetFocusedRowCellValue("qIssuerCode"))
-                Dim IssuerGrpCode As String = CStr(GridUC1._GridView.GetFocusedRowCellValue("qIssuerGrpCode"))
-                Dim rank As String = CStr(GridUC1._GridView.GetFocusedRowCellValue("qRank"))
-                Dim rating As String = CStr(GridUC1._GridView.GetFocusedRowCellValue("Rating"))
+                Dim IssuerCode As String = Convert.ToString(GridUC1._GridView.GetFocusedRowCellValue("qIssuerCode"))
+                Dim IssuerGrpCode As String = Convert.ToString(GridUC1._GridView.GetFocusedRowCellValue("qIssuerGrpCode"))
+                Dim rank As String = Convert.ToString(GridUC1._GridView.GetFocusedRowCellValue("qRank"))
+                Dim rating As String = Convert.ToString(GridUC1._GridView.GetFocusedRowCellValue("Rating"))
                 V.SetIssuerCode(IssuerCode)
                 V.SetIssuerGrpCode(IssuerGrpCode)
                 V.SetRank(rank)
