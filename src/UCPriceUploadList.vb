@@ -39,8 +39,9 @@ Public Class UCPriceUploadList
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim N As New FormPriceUpload
-            N.ShowDialog()
+            Using N As New FormPriceUpload
+                N.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -77,7 +78,7 @@ Public Class UCPriceUploadList
         Try
             ' A negative handle means no data row is focused, so there is nothing to edit.
             If GridUC1._GridView.FocusedRowHandle >= 0 Then
-                Dim N As New FormPriceUpload
+                Using N As New FormPriceUpload
                 ' A null in any of these four cells makes CStr or CInt throw, which goes to the
                 ' handler below and no dialog is shown.
                 N.SetValues(CStr(GridUC1._GridView.GetFocusedRowCellValue("qFunctionName")), _
@@ -85,6 +86,7 @@ Public Class UCPriceUploadList
                             CInt(GridUC1._GridView.GetFocusedRowCellValue("Cycle")), _
                             CInt(GridUC1._GridView.GetFocusedRowCellValue("Process")))
                 N.ShowDialog()
+                End Using
                 ' The list is reloaded whatever the dialog result, so any saved change shows.
                 FillGrid()
             End If
