@@ -32,6 +32,7 @@ Public Class UCPrincipalList
                 frm.SetBAmla(True)
                 frm.SetPrincipalCode(sPrincipal, "Edit")
                 frm.ShowDialog()
+                frm.Dispose()
                 ' The list reloads after the dialog closes, whatever the user did in it.
                 FillGrid()
             End If
@@ -53,6 +54,7 @@ Public Class UCPrincipalList
             Dim frm As New FormFundPrincipal()
             frm.SetBAmla(True)
             frm.ShowDialog()
+            frm.Dispose()
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -68,6 +70,7 @@ Public Class UCPrincipalList
                 FormREC.SetPrincipalCode(sCode, "Duplicate")
                 FormREC.SetBAmla(True)
                 FormREC.ShowDialog()
+                FormREC.Dispose()
                 FillGrid()
             End If
 
