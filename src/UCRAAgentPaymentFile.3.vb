@@ -185,7 +185,7 @@ Partial Public Class UCRAAgentPaymentFile
                                         row_inv(dtPaymentUploadUTF.Columns("BankAccName")) = GroupBankAccName
                                         row_inv(dtPaymentUploadUTF.Columns("StockName")) = ""
                                         row_inv(dtPaymentUploadUTF.Columns("TrnDesc")) = ""
-                                        row_inv(dtPaymentUploadUTF.Columns("DebittingBankAcc")) = dtPayment.Item(i).DebittingBankAcc
+                                        row_inv(dtPaymentUploadUTF.Columns("DebittingBankAcc")) = CurrentDebittingBankAcc
                                         dtPaymentUploadUTF.Rows.Add(row_inv)
 
                                         ' Reseeds every group field from the row whose key
@@ -219,6 +219,7 @@ Partial Public Class UCRAAgentPaymentFile
                                         If GroupBankAccName = "N/A" AndAlso GroupBankAcc = "N/A" Then
                                             GroupBankAccName = dtPaymentUpload(i)("BankAccName")
                                             GroupBankAcc = dtPaymentUpload(i)("qBankAcc")
+                                            GroupICBC2Code = dtPaymentUpload(i)("BICCode")
                                         End If
                                     Else
                                         Dim row_inv As DataRow = dtPaymentUploadUTF.NewRow
@@ -451,7 +452,7 @@ Partial Public Class UCRAAgentPaymentFile
 
                                     Grouptranid = dtPaymentFile(i)("qTranID")
                                     Grouppaymentid = dtPaymentFile(i)("qPaymentID")
-                                    GroupFundCode = dtPaymentFile(0)("qCPCode")
+                                    GroupFundCode = dtPaymentFile(i)("qCPCode")
                                     GroupIDType = dtPaymentFile(i)("IDType")
                                     GroupBeneficiaryID = dtPaymentFile(i)("BeneficiaryID")
                                     GroupBeneficiaryBankAcc = dtPaymentFile(i)("BeneficiaryBankAcc")
@@ -517,8 +518,8 @@ Partial Public Class UCRAAgentPaymentFile
 
                                     Grouptranid = dtPaymentFile(i)("qTranID")
                                     Grouppaymentid = dtPaymentFile(i)("qPaymentID")
-                                    GroupFundCode = dtPaymentFile(0)("qCPCode")
-                                    GroupIDType = dtPaymentFile(0)("IDType")
+                                    GroupFundCode = dtPaymentFile(i)("qCPCode")
+                                    GroupIDType = dtPaymentFile(i)("IDType")
                                     GroupBeneficiaryID = dtPaymentFile(i)("BeneficiaryID")
                                     GroupBeneficiaryBankAcc = dtPaymentFile(i)("BeneficiaryBankAcc")
                                     GroupBeneficiaryName = dtPaymentFile(i)("BeneficiaryName")
