@@ -96,7 +96,7 @@ Partial Public Class UCRAAgentPaymentFile
         ' The next batch number is the highest numeric qBatchID plus one, with 'N/A' excluded. For
         ' example, stored IDs "7", "41" and "N/A" give 42.
         Dim newBatchID As String = FendarenServices.UtilityService.GetDesc("TOP 1 TRY_CAST(qBatchID AS float)", "BoAAAPaymentSettlementTrn", "ISNUMERIC(qBatchID)", "1", " and qBatchID <> 'N/A' order by TRY_CAST(qBatchID AS float) desc")
-        teBatchID.Text = (CInt(newBatchID) + 1).ToString()
+        If ceAutoAssign.Checked Then teBatchID.Text = (CInt(newBatchID) + 1).ToString()
 
         If MessageBox.Show("Are you sure to batch " + teBatchID.Text + "?", MYLanguage.Str_AreYouSure, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ShowWaitForm(True)
