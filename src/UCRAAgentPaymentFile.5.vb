@@ -40,7 +40,11 @@ Partial Public Class UCRAAgentPaymentFile
                         ' A row produces Ceiling(Amount / 10,000,000) records, e.g. 25,000,000
                         ' gives 3. If they would push the file past 99, the file is closed and the
                         ' whole row goes to the next one, so a row's records never span two files.
-                        If CInt(Math.Ceiling(dtPrint(i)("Amount") / 10000000)) + printCount > 99 Then
+                        If CInt(Math.Ceiling(Abs(CDbl(dtPrint(i)("Amount"))) / 10000000)) > 99 Then
+                            MessageBox.Show("An amount is too large to print in one file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Return False
+                        End If
+                        If CInt(Math.Ceiling(Abs(CDbl(dtPrint(i)("Amount"))) / 10000000)) + printCount > 99 Then
                             sw.Write("99|" + printCount.ToString + "|" + tAmount.ToString("F2") + "|" + CStr(tHashValue) + "|||||||||||||||||||||||||")
                             sw.Write(sw.NewLine)
                             ' startIndex = i, not i + 1, because this row has not been written
@@ -216,6 +220,7 @@ Partial Public Class UCRAAgentPaymentFile
                         sw.Write(sw.NewLine)
                         startIndex = i + 1
                         isPrinted = True
+                        If Not HasSelectedFrom(dtPrint, i + 1) Then Exit Do
                         Exit For
                     End If
                 Next
@@ -233,6 +238,13 @@ Partial Public Class UCRAAgentPaymentFile
 
         printCN = True
         Exit Function
+    End Function
+
+    Private Function HasSelectedFrom(dt As DataTable, start As Integer) As Boolean
+        For k As Integer = start To dt.Rows.Count - 1
+            If dt.Rows(k)("Select") = True Then Return True
+        Next
+        Return False
     End Function
 
     Private Sub btnSettle_Click(sender As Object, e As EventArgs) Handles btnSettle.Click
