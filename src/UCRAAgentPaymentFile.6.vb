@@ -137,7 +137,7 @@ Partial Public Class UCRAAgentPaymentFile
                 ' Catch below. The filter uses payee, currency and bank account, the same three
                 ' keys that the tick handler groups by.
                 dtFilter = dtPaymentUpload.Select(String.Concat("qCPCode = '", sCPCode, "'", " and ", "qCurrencyCode = '", sCurrency, "'", " and ", "qBankAcc = '", sBankAcc, "'")).CopyToDataTable
-                Dim Dlg As New FormRAPaymentFileDetails(dtFilter, sCPCode)
+                Using Dlg As New FormRAPaymentFileDetails(dtFilter, sCPCode)
                 Me.Cursor = Cursors.WaitCursor
                 Dlg.ShowDialog()
                 dt = Dlg.ReturnDT()
@@ -182,6 +182,7 @@ Partial Public Class UCRAAgentPaymentFile
                     End If
 
                 End If
+                End Using
                 Me.Cursor = Cursors.Default
 
             End If
