@@ -120,7 +120,7 @@ Partial Public Class UcRAGAgentPayment
 
         If e.Column.FieldName = "TaxAmt" Then
             ' A hand-edited tax amount overrides the rate; only the net is recalculated.
-            DTSum.Rows(intRowIndex).Item("NetAmtPayable") = DTSum.Rows(intRowIndex).Item("GrossAmtPayable") - DTSum.Rows(intRowIndex).Item("TaxAmt")
+            DTSum.Rows(intRowIndex).Item("NetAmtPayable") = DTSum.Rows(intRowIndex).Item("GrossAmtPayable") - If(IsDBNull(DTSum.Rows(intRowIndex).Item("TaxAmt")), 0, DTSum.Rows(intRowIndex).Item("TaxAmt"))
         End If
 
         If e.Column.FieldName = "WTHRate" Then
@@ -162,8 +162,9 @@ Partial Public Class UcRAGAgentPayment
 
             ' The summary grid opens details with 0 and no transaction id, using the row's gross
             ' amount; the transaction list passes 1 and its transaction id.
-            Dim frmtemp As New FormRAGAgentPaymentDetails(sAgentCode, 0, "", sCurrency, rdgBusinessType.EditValue, IIf(cmbComAssetClass.EditValue = "ALL", "%%", cmbComAssetClass.EditValue), sCoBankAccountNo, False, "%%", decAmt)
-            frmtemp.ShowDialog()
+            Using frmtemp As New FormRAGAgentPaymentDetails(sAgentCode, 0, "", sCurrency, rdgBusinessType.EditValue, IIf(cmbComAssetClass.EditValue = "ALL", "%%", cmbComAssetClass.EditValue), sCoBankAccountNo, False, "%%", decAmt)
+                frmtemp.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -243,6 +244,7 @@ Partial Public Class UcRAGAgentPayment
         ' This is raised before the selected rows are read and lowered on each exit path, so
         ' selection events leave the Select flags alone meanwhile.
         _isSaving = True
+        Try
         Dim dtRevData As DataTable = GetSelectedPaymentRows()
         dtRevData.TableName = "RevAgentPmt"
 
@@ -263,12 +265,15 @@ Partial Public Class UcRAGAgentPayment
 
         End If
 
-        _isSaving = False
+        Finally
+            _isSaving = False
+        End Try
     End Sub
 
     Private Sub UpdateAgentPaymentTrn()
 
         _isSaving = True
+        Try
         Dim dtUpdData As DataTable = GetSelectedPaymentRows()
         dtUpdData.TableName = "UpdAgentPmt"
 
@@ -286,7 +291,9 @@ Partial Public Class UcRAGAgentPayment
 
         End If
 
-        _isSaving = False
+        Finally
+            _isSaving = False
+        End Try
     End Sub
 
     Private Sub btnEList_Click(sender As Object, e As EventArgs) Handles BtnEList.Click

@@ -187,10 +187,10 @@ Partial Public Class UcRAGAgentPayment
             row("PaymentRef") = ""
         Next
 
-        ' Only the rate and tax stay editable; the net amount cannot be typed into.
+        ' Only the rate and tax stay editable; the net amount is worked out from them, and its grid
+        ' column cannot be typed into.
         dtResult.Columns("WTHRate").ReadOnly = False
         dtResult.Columns("TaxAmt").ReadOnly = False
-        dtResult.Columns("NetAmtPayable").ReadOnly = True
 
         Return dtResult
     End Function
