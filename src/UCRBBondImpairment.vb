@@ -173,6 +173,7 @@ Public Class UCRBBondImpairment
 
             Me.Cursor = Cursors.Default
             ImpairmentForm.ShowDialog()
+            ImpairmentForm.Dispose()
             ' Reruns the enquiry with the current filters once the dialog closes, so the grid
             ' reflects any changes saved in the form.
             btnEnquiry_Click(sender, e)
