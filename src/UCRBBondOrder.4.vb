@@ -113,6 +113,7 @@ Partial Public Class UCRBBondOrder
                                     End If
 
                                     DTView(iRow).Item("qRepID") = v_DTInstruction(i).qRepresentativeID
+                                    Exit For
 
                                 End If
                             Next
