@@ -9,11 +9,10 @@ Partial Public Class UCRBBondOrder
         Try
             If gcBondPurchase.DataSource IsNot Nothing Then
                 Dim BondView As DevExpress.XtraGrid.Views.Grid.GridView = CType(gcBondPurchase.DefaultView, DevExpress.XtraGrid.Views.Grid.GridView)
-                ' Rows are matched to grid row handles by position. Each row's own AllocateUnit is
-                ' written back so the grid handles the value again after a price change.
-                Dim DTBondPurchase As DataTable = CType(gcBondPurchase.DataSource, DataTable).DefaultView.ToTable
-                For i As Integer = 0 To DTBondPurchase.Rows.Count - 1
-                    Dim Allocate As Double = DTBondPurchase(i)("AllocateUnit")
+                ' Each row handle's own AllocateUnit is written back, so the grid handles the value
+                ' again after a price change, whatever the grid's sorting or grouping.
+                For i As Integer = 0 To BondView.DataRowCount - 1
+                    Dim Allocate As Double = BondView.GetDataRow(i)("AllocateUnit")
                     BondView.SetRowCellValue(i, "AllocateUnit", Allocate)
                     BondView.FocusedRowHandle = i
                 Next
@@ -127,8 +126,7 @@ Partial Public Class UCRBBondOrder
             Me.Cursor = Cursors.WaitCursor
             ' Only funds with a positive allocation go to the breach form. ToTable passes a copy
             ' holding just those rows.
-            DTBreach.DefaultView.RowFilter = "AllocateUnit >0"
-            DTBreach = DTBreach.DefaultView.ToTable()
+            DTBreach = New DataView(DTBreach, "AllocateUnit >0", "", DataViewRowState.CurrentRows).ToTable()
             frmBreach.SetDataTable(DTBreach, "BND", cmbBndStock.Text.ToString, sTrnMode, "O", lDays)
             frmBreach.ShowDialog()
             Me.Cursor = Cursors.Default
@@ -152,11 +150,13 @@ Partial Public Class UCRBBondOrder
             If sRepID = "" Then Exit Sub
 
             DTInstructionList = RadarPortFolioService.GetFoAAAInstructionTrnByMultipleID(sRepID)
-            ' Only the first returned instruction's status is checked.
-            If DTInstructionList(0).Status = "DONE" Then
-                MsgBox("This record already been allocated", MsgBoxStyle.Critical, "Action Deny")
-                Return
-            End If
+            ' Every returned instruction's status is checked.
+            For Each InsRow In DTInstructionList
+                If InsRow.Status = "DONE" Then
+                    MsgBox("This record already been allocated", MsgBoxStyle.Critical, "Action Deny")
+                    Return
+                End If
+            Next
             LoadInstruction(DTInstructionList)
             If cmbBndStock.Text <> "" Then LoadStockDetails(cmbBndStock.Text)
             ' This makes the save keep the loaded InstructionIDs instead of drawing new run
@@ -220,7 +220,7 @@ Partial Public Class UCRBBondOrder
                     bLimitCheck = False
                 End If
                 'Check if sell unit breach total hold units
-                If sTranType = "OS" Then
+                If sTranType = "BS" Then
                     If DTView(j)("AllocateUnit") > DTView(j)("TTLUnit") Then
                         MsgBox(MYLanguage.Str_SellUnitErr, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MYLanguage.Str_Error)
                         Exit Sub
@@ -253,6 +253,7 @@ Partial Public Class UCRBBondOrder
                 MsgBox(MYLanguage.Str_SaveSuccessfully)
             Else
                 MsgBox("Save Unsuccessful")
+                Exit Sub
             End If
 
             If bWSFlag Then
