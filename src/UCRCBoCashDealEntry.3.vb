@@ -279,6 +279,8 @@ Partial Public Class UCRCBoCashDealEntry
                                 End If
                                 ShowWaitForm(False)
                                 MessageBox.Show(StrMsgSave, StrMsgSuccessful, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            Else
+                                Exit Sub
                             End If
                         End If
                     ElseIf btnSave.Text = StrModeUpdate Then
@@ -291,6 +293,8 @@ Partial Public Class UCRCBoCashDealEntry
                             End If
                             ShowWaitForm(False)
                             MessageBox.Show(StrMsgSave, StrMsgSuccessful, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Else
+                            Exit Sub
                         End If
                     End If
                     Init()
@@ -301,7 +305,11 @@ Partial Public Class UCRCBoCashDealEntry
                     Dim strCashEventLine As String = ""
                     strCashEventLine = DTGrid(0).Item("qEventTrxID").ToString()
                     ShowWaitForm(True)
-                    FendarenServices.CashService.ReverseCashMultipleEventAsync(strCashEventLine, CBool(chkOverWriteAccDate.EditValue), CBool(chkOverWriteAccDate.EditValue))
+                    If FendarenServices.CashService.ReverseCashMultipleEvent(strCashEventLine, CBool(chkOverWriteAccDate.EditValue), CBool(chkOverWriteAccDate.EditValue)) = False Then
+                        ShowWaitForm(False)
+                        MessageBox.Show("Reversal Failed.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
+                    End If
                     ShowWaitForm(False)
                 End If
                 ShowWaitForm(True)
