@@ -90,6 +90,7 @@ Partial Public Class UCRCBoCashDealEntry
                 bCompleted = False
             End If
         Catch ex As Exception
+            UpdateCashDeal = False
             ' The wait form is closed here as well, so a failing service call does not leave it
             ' open.
             ShowWaitForm(False)
@@ -167,6 +168,7 @@ Partial Public Class UCRCBoCashDealEntry
 
 
         Catch ex As Exception
+            SaveBA = False
             ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -231,6 +233,7 @@ Partial Public Class UCRCBoCashDealEntry
             FrCash.Init()
             FrCash.ShowDialog()
             DTGrid = FrCash.ReturnSelectedTran
+            FrCash.Dispose()
             If DTGrid Is Nothing Then
                 Cursor = Cursors.Default
                 Exit Sub
