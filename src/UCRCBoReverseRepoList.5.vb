@@ -128,7 +128,7 @@ Partial Public Class UCRCBoReverseRepoList
                     Next
                     Dim DsFreezeMargin As New FendarenServiceRef.RS_CashService.DsProGenBo.BoAAAManualJournalTrnDataTable
                     ' Margin GL keys come from the facility in EditFreezeID. That is the edited
-                    ' facility in edit mode and whatever value remains otherwise.
+                    ' facility in edit mode and empty for a new booking.
                     DsFreezeMargin = FendarenServiceRef.FendarenServices.CashService.GetMarginByqFacilityID(EditFreezeID)
 
                     Dim DTMargin As New DataTable
@@ -272,6 +272,7 @@ dAutoSettleInt, "", dTotalNominalUnitAmount, bIsRepo, DTCollateral, DTMargin, dT
                 frmSel.ShowDialog()
 
                 EditTrnID = frmSel.ReturnSelectedTrnID()
+                frmSel.Dispose()
 
                 ' An empty ID means nothing was chosen in the listing dialog.
                 If EditTrnID = "" Then Me.Cursor = Cursors.Default : Exit Sub
@@ -369,6 +370,8 @@ dAutoSettleInt, "", dTotalNominalUnitAmount, bIsRepo, DTCollateral, DTMargin, dT
             End Try
         Else
             ' EditValue and Text are both cleared on cancel.
+            EditFreezeID = ""
+            EditTrnID = ""
             lblEditMode.Text = ""
             rgRROD.EditValue = ""
             rgRROD.Text = ""
