@@ -229,14 +229,14 @@ Public Class UCRCCashFlowManagement
                 DTCashFlowTrn(i)("Selection") = False
             Next
 
+            Me.grdTrn.DataSource = DTCashFlowTrn
+
             ' The select-all box is enabled only when rows come back, and it is unticked to match
             ' the fresh rows.
             If DTCashFlowTrn.Rows.Count > 0 Then
                 Me.chkSelectAll.Enabled = True
                 Me.chkSelectAll.Checked = False
             End If
-
-            Me.grdTrn.DataSource = DTCashFlowTrn
             Me.grdCashFlowTrn.BestFitColumns()
 
             LoadCshFlow = True
@@ -305,12 +305,14 @@ Public Class UCRCCashFlowManagement
             ' state.
             SplashScreenManager.CloseForm(False)
             SplashScreenManager.ShowForm(Me, GetType(FormProcessing), True, True)
+            Try
+                SplashScreenManager.Default.SetWaitFormCaption("Regenerating Cash Flow")
+                SplashScreenManager.Default.SetWaitFormDescription("Please wait...")
 
-            SplashScreenManager.Default.SetWaitFormCaption("Regenerating Cash Flow")
-            SplashScreenManager.Default.SetWaitFormDescription("Please wait...")
-
-            FendarenServices.ProcessingService.SodGenTranCsh(0, "")
-            SplashScreenManager.CloseForm(False)
+                FendarenServices.ProcessingService.SodGenTranCsh(0, "")
+            Finally
+                SplashScreenManager.CloseForm(False)
+            End Try
             XtraMessageBox.Show("Cash Flow Regenerated", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' init reloads the data and then the grid is cleared, so the user has to load again to
             ' see the regenerated flows.
