@@ -254,9 +254,9 @@ Public Class UCRCCashProjectionSummary
                 dSetDate = PivotGridControl1.GetFieldValue(PivotGridControl1.Fields("SetDate"), e.ColumnIndex)
 
 
-                DTCashFlow = FendarenServices.RadarCashService.GetCashProjection(CDate(dSetDate), CStr(sFundCode), iCmdForeignIndex)
+                Dim DTCashFlowDetail As DataTable = FendarenServices.RadarCashService.GetCashProjection(CDate(dSetDate), CStr(sFundCode), iCmdForeignIndex)
 
-                Dim frm As New FormRCCashProjectionDrillDown(DTCashFlow)
+                Dim frm As New FormRCCashProjectionDrillDown(DTCashFlowDetail)
                 frm = Nothing
 
 
@@ -349,7 +349,7 @@ Public Class UCRCCashProjectionSummary
     End Sub
 
     Private Sub ExportPivotGridToExcel()
-        Dim saveFileDialog As New SaveFileDialog()
+        Using saveFileDialog As New SaveFileDialog()
         saveFileDialog.Filter = "Excel Files|*.xlsx;*.xls|All Files|*.*"
         saveFileDialog.Title = "Save Pivot Grid Data"
 
@@ -363,5 +363,6 @@ Public Class UCRCCashProjectionSummary
                 If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
             End Try
         End If
+        End Using
     End Sub
 End Class
