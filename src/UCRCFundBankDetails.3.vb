@@ -128,6 +128,7 @@ Partial Public Class UCRCFundBankDetails
 
             BankGLodDt = FendarenServices.RadarCashService.GetCashProjectionSummaryByTodaySettFlag(_fundcode, dtcurrDate, dtcurrDate, 0, CmbCurrency.Text)
             Dim drilldownform As New FormRCFundBankDetailsDrillDown(BankGLodDt)
+            drilldownform.Dispose()
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy")
