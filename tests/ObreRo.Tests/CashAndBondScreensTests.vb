@@ -437,4 +437,63 @@ Public Class CashAndBondScreensTests
         IO.File.Delete(badFile)
         IO.File.Delete(goodFile)
     End Sub
+
+    ' CASH > Placement Entry > Edit: the placements of a day listed and the listing closed with its
+    ' close box, not Edit, the screen loads none of them.
+    <Fact>
+    Public Sub PlacementListingClosedWithoutEditLoadsNoPlacement()
+        SignIn()
+        Dim dealt As String = "PLC" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim tradeDate As Date = AppServer.Calendar.BizDate(0, 0).AddDays(-45)
+        AppServer.Store.Insert("BoCshEventTrn", "qEventTrxID", dealt, "qTrnCode", "FP", "qFundCode", "FUND01", "qStockCode", "FDP*MYR*CPP5", "qCPCode", "CPP5", "SettCurrency", "MYR", "qBankAccNo", "BANKAC01",
+                               "TradeDate", tradeDate, "MaturityDate", tradeDate.AddDays(30), "TranYTM", 0.03, "UnitFaceValue", 200000, "Interest", 0, "CshTrnAccruedValuation", 0, "CustodianCode", "CUST01")
+        Dim uc As New ObreRo.UCRCBoCashDealEntry
+        Dim listed As List(Of String) = Nothing, loaded As String = Nothing
+        Try
+            OpenTab(uc, "Placement Entry", Sub()
+                                               WhenShown(Of ObreRo.FormRPCashTranListing)(Sub(f)
+                                                                                              Find(Of DateEdit)(f, "dtTradeDate").DateTime = tradeDate
+                                                                                              Find(Of LookUpEdit)(f, "cmbFundCode").EditValue = "FUND01"
+                                                                                              Press(f, "btnList")
+                                                                                              listed = ListedIn(Find(Of GridControl)(f, "gcCshTrn"), "qEventTrxID")
+                                                                                              f.Close()
+                                                                                          End Sub)
+                                               Press(uc, "btnEdit")
+                                               loaded = Find(Of TextEdit)(uc, "txtTrnID").Text
+                                           End Sub)
+        Finally
+            AppServer.Store.Delete("BoCshEventTrn", "qEventTrxID", dealt)
+        End Try
+        Assert.Contains(dealt, listed)
+        Assert.Equal("", loaded)
+    End Sub
+
+    ' PORTFOLIO > Cash Deal Entry: a placement filled in and answered No at Save's question stays on the
+    ' screen as entered, and nothing reaches the server.
+    <Fact>
+    Public Sub CashDealEntryKeepsThePlacementEnteredWhenSaveIsAnsweredNo()
+        SignIn()
+        Dim uc As New ObreRo.UCRCBoCashDealEntry
+        Dim remark As String = "S5A kept " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim kept As String = Nothing
+        OpenTab(uc, "Placement Entry", Sub()
+                                           Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND01")
+                                           Find(Of ComboBoxEdit)(uc, "CmdTranCode").SelectedIndex = 1
+                                           PickFromList(uc, "CmbFI", "CPP5", Controls.ButtonPredefines.Combo)
+                                           PickFromList(uc, "cmbMMType", "FDP", Controls.ButtonPredefines.Combo)
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSettCur").SetMyValue("MYR")
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbSourceBankAcc").SetMyValue("S5A-ACC-01")
+                                           Find(Of DateEdit)(uc, "dtTradeDate").DateTime = bizDate
+                                           Find(Of DateEdit)(uc, "dtMaturityDate").DateTime = bizDate.AddDays(30)
+                                           Find(Of CalcEdit)(uc, "calcIntRate").EditValue = 3.65D
+                                           Find(Of TextEdit)(uc, "txtAmount").Text = "1000000"
+                                           Find(Of RichTextBox)(uc, "rtbRemarks").Text = remark
+                                           Answers.Enqueue(DialogResult.No)
+                                           Press(uc, "btnSave")
+                                           kept = Find(Of TextEdit)(uc, "txtAmount").Text & " " & Find(Of RichTextBox)(uc, "rtbRemarks").Text
+                                       End Sub)
+        Assert.Equal("1000000 " & remark, kept)
+        Assert.DoesNotContain(StoreRows("BoCshEventTrn"), Function(r) Convert.ToString(r("Remarks")) = remark)
+    End Sub
 End Class

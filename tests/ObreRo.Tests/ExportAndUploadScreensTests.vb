@@ -259,6 +259,26 @@ Public Class ExportAndUploadScreensTests
         Assert.Equal({"2026-09-10", "2027-08-10"}, {agedPayments.First(), agedPayments.Last()})
     End Sub
 
+    ' CASH > Working > Cash Projection Summary: after a cell's drill-down, unticking GL Bank Balance shows the
+    ' summary without the bank balance, the fund's daily flows as before, not the drilled-down flows.
+    <Fact>
+    Public Sub CashProjectionSummaryShowsItsSummaryWithoutGLBankBalanceAfterADrillDown()
+        SignIn()
+        Dim days As String() = FlowDays()
+        Dim UC As New UCRCCashProjectionSummary
+        Dim daily As String() = Nothing
+        Tab(UC, "Cash Flow Projection",
+            Sub()
+                Press(UC, "btnLoad")
+                Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkCumalative").Checked = False
+                WhenShown(Of FormRCCashProjectionDrillDown)(Sub(f) f.Close())
+                DoubleClickPivot(UC, "FUND02", days(0))
+                Find(Of DevExpress.XtraEditors.CheckEdit)(UC, "chkGLBankBalance").Checked = False
+                daily = PivotCells(UC, "FUND02", "Outflow", days(0), days(1))
+            End Sub)
+        Assert.Equal({"-100", "-40"}, daily)
+    End Sub
+
     ' ---- helpers ----
 
     ''' <summary>The cells of the pivot's row of that fund and category under the settlement dates given, as the screen shows them.</summary>

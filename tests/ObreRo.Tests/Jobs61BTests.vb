@@ -85,4 +85,36 @@ Public Class Jobs61BTests
         End Try
     End Sub
 
+    ' COMPLIANCE > Breach Approval: a dealer's additional limit request (a DAL breach) rejected is stored rejected,
+    ' no longer pending.
+    <Fact>
+    Public Sub AdditionalLimitRequestRejectedIsStoredRejected()
+        SignIn()
+        Dim breach As String = "D61B" & DateTime.Now.Ticks.ToString().Substring(10)
+        Dim tradeDate As New Date(2026, 1, 9)
+        AppServer.Store.Insert("_FoAAABreachAprTrn", "qBreachID", breach, "TradeDate", tradeDate, "qFundCode", "FUND01", "qStockCode", "1155", "qProductType", "EQT", "BreachType", "DAL", "FaceValue", 1000, "ApprovalFlag", "P", "KeyInBy", "admin", "KeyInDate", tradeDate)
+        Dim flag As String = Nothing
+        Try
+            Dim UC As New UCComplianceBreach
+            OpenTab(UC, "Breach Approval",
+                    Sub()
+                        Find(Of ComboBoxEdit)(UC, "CmbProductType").SelectedIndex = 3
+                        Find(Of DateEdit)(UC, "dtTradeDate").DateTime = tradeDate
+                        Press(UC, "btnBrowse")
+                        Dim view = ViewOf(UC, "gcBreachTran")
+                        view.FocusedRowHandle = ShownIn(view, "qBreachID").IndexOf(breach)
+                        WhenShown(Of FormRadarAuditBreachDetails)(Sub(f)
+                                                                      Find(Of MemoEdit)(f, "mmRemarks").Text = "Not needed today"
+                                                                      Answers.Enqueue(DialogResult.Yes)
+                                                                      Press(f, "btnReject")
+                                                                  End Sub)
+                        DoubleClickGrid(Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcBreachTran"))
+                    End Sub)
+            flag = Convert.ToString(AppServer.Store.Table("_FoAAABreachAprTrn").Select().Single(Function(r) Convert.ToString(r("qBreachID")) = breach)("ApprovalFlag"))
+        Finally
+            AppServer.Store.Delete("_FoAAABreachAprTrn", "qBreachID", breach)
+        End Try
+        Assert.Equal("R", flag)
+    End Sub
+
 End Class

@@ -494,6 +494,83 @@ Public Class JoinedPricingScreensTests
         Assert.False(CBool(lockedAfterUndo))
     End Sub
 
+    ' UNIT PRICING > Process Unit Pricing > Unit Input > Fund Switch, New: a switch saved on the value
+    ' date the user entered leaves the form on that date, so the next switch is saved on it as well.
+    <Fact>
+    Public Sub ClassFundSwitchFormKeepsTheEnteredValueDateForTheNextSwitch()
+        SignIn()
+        Dim f As New FormUnitPricingClassFundSwitch
+        f.Init(False, #2031-07-01#, "", "", "")
+        Dim shownAfterSave As Date
+        Dim fillAndSave = Sub(fundFrom As String, fundTo As String)
+                              f.cmbBaseFundCode.SetMyValue("FUND01")
+                              f.cmbFundCodeFrom.SetMyValue(fundFrom)
+                              f.cmbFundCodeTo.SetMyValue(fundTo)
+                              f.cmbCurrPair.SetMyValue("USD/MYR")
+                              f.calcSwitchExRate.EditValue = 4D
+                              f.CalcEditUnitFrom.EditValue = 1000D
+                              f.CalcEditUnitTo.EditValue = 250D
+                              f.CalcEditAmountFrom.EditValue = 1020D
+                              f.BtnOk.PerformClick()
+                          End Sub
+        OpenDialog(f, Sub()
+                          f.DateEditValueDate.DateTime = #2031-07-02#
+                          fillAndSave("FUND01", "FUND03")
+                          shownAfterSave = f.DateEditValueDate.DateTime
+                          fillAndSave("FUND03", "FUND01")
+                      End Sub)
+        Assert.Equal(#2031-07-02#, shownAfterSave)
+        Dim saved As String() = AppServer.Store.Table("BoAAAUPricingSwitchTrn").Rows.Cast(Of DataRow).Where(Function(r) AppServer.Store.Same(r("qValDate"), #2031-07-02#)).Select(Function(r) CStr(r("FundFrom"))).ToArray()
+        Assert.Equal({"FUND01", "FUND03"}, saved.OrderBy(Function(c) c).ToArray())
+    End Sub
+
+    ' UNIT PRICING > Process Unit Pricing > Fund Income Distribution: an event opened from the list and
+    ' deleted before it is saved is not reported as saved; the user is told it was not found.
+    <Fact>
+    Public Sub FundIncomeDistributionEventDeletedBeforeSavingIsNotReportedAsSaved()
+        SignIn()
+        AppServer.Store.Insert("aaAAAFundIncomeDistEvent", "qEventID", "FIDB0901", "qFundCode", "FUND02", "SupplierCode", "CUST02", "Description", "Interim distribution", "DistType", "INC", "DistNo", "1",
+                               "EntitlementDate", #2031-08-17#, "ExDate", #2031-08-18#, "PaymentDate", #2031-08-25#, "ReInvestDate", #2031-08-25#, "CumPrice", 1.02, "ExPrice", 1, "GrossDistPerUnit", 0.02,
+                               "DistributionPerUnit", 0.0152, "NAVBeforeDistribution", 1020000, "NAVAfterDistribution", 1000000, "ReinvestAmt", 0, "ReinvestUnit", 0, "TotalUnits", 1000000, "TaxableIncome", 20000,
+                               "TaxRate", 0.24, "LocalTaxation", 4800, "ForeignTaxation", 0, "NonAllowableExp", 0, "NonTaxableInc", 0, "DividendEqualization", 0, "TotalDistribution", 20000, "WTHTaxRate", 0,
+                               "WTHTaxUnit", 0, "WTHTaxAmt", 0, "NetDistAmount", 15200, "UnitSplitFactor", 1, "Status", "A", "StatusDesc", "A")
+        Dim uc As New UcRUPProcUnitPricing
+        Dim opened As String = Nothing
+        OpenTab(uc, "Process Unit Pricing", Sub()
+                                                uc.cboPricingMode.SelectedIndex = 1
+                                                uc.DateEditPricingDate.DateTime = #2031-08-18#
+                                                WhenShown(Of FormUnitPricingFundIncomeDist)(Sub(list)
+                                                                                                list.BandedGridViewFIDInput.FocusedRowHandle = Shown(list.BandedGridViewFIDInput, "qEventID").IndexOf("FIDB0901")
+                                                                                                WhenShown(Of FormUnitPricingFundIncomeDistRec)(Sub(f)
+                                                                                                                                                   opened = f.txtDescription.Text
+                                                                                                                                                   AppServer.Store.Delete("aaAAAFundIncomeDistEvent", "qEventID", "FIDB0901")
+                                                                                                                                                   f.BtnSave.PerformClick()
+                                                                                                                                               End Sub)
+                                                                                                DoubleClickGrid(list.GridUPInput)
+                                                                                            End Sub)
+                                                uc.btnFundIncDist.PerformClick()
+                                            End Sub)
+        Assert.Equal("Interim distribution", opened)
+        Assert.DoesNotContain("Fund Income Distribution Event ID: FIDB0901 Saved.", Messages)
+        Assert.Contains("Event not found.", Messages)
+    End Sub
+
+    ' UNIT PRICING > Process Unit Pricing, a fund's pricing record: two checks failed by equal and opposite
+    ' amounts (BS vs GAV 5, BS vs PL -5) show the record's state as an error, not as clear.
+    <Fact>
+    Public Sub UnitPricingRecordShowsAnErrorWhenTwoChecksFailByOppositeAmounts()
+        SignIn()
+        For Each day As Object() In {New Object() {#2031-07-09#, 0D, 0D, "Y"}, New Object() {#2031-07-10#, 5D, -5D, "N"}}
+            AppServer.Store.Insert("BoAAAUPricingTrn", "qFundCode", "UPF6X1", "qValDate", day(0), "CloseFlag", day(3), "NAV", 3046000, "GAV", 3056000, "BuyPrice", 1.523, "SellPrice", 1.545,
+                                   "TotalUnits", 2000000, "PubPriceRnding", 4, "UnitRatio", 1, "ExchgRate", 1, "RefFundCode", "UPF6X1", "qCurrencyCode", "MYR", "UPMethod", 1, "ExtFlag", 0,
+                                   "CheckZero", 0, "CheckTB", day(1), "CheckBS", day(2), "CheckZeroAll", 0, "CheckBFTB", 0, "CheckVal", 0, "PriceChange", 0, "PriceChangeChk", 0, "UnitCreationMethod", "NAV")
+        Next
+        Dim state As Integer = -1
+        Dim rec As New FormUnitPricingRec("UPF6X1", #2031-07-10#, #2031-07-09#, 0)
+        OpenDialog(rec, Sub() state = CType(GetType(FormUnitPricingRec).GetProperty("StateIndicatorComponent4", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(rec), DevExpress.XtraGauges.Win.Gauges.State.StateIndicatorComponent).StateIndex)
+        Assert.Equal(1, state)
+    End Sub
+
     ''' <summary>The values of a column in the rows the view shows, in their order.</summary>
     Private Shared Function Shown(ByVal view As GridView, ByVal field As String) As List(Of String)
         Return Enumerable.Range(0, view.RowCount).Select(Function(h) Convert.ToString(view.GetRowCellValue(h, field))).ToList()

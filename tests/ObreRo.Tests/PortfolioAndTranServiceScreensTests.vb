@@ -378,4 +378,18 @@ Public Class PortfolioAndTranServiceScreensTests
         Assert.Equal(30D, CDec(AppServer.Store.Table("aaAAAStrategyStockSdf").Select("qStrategyCode = 'MODEL11' AND qStockCode = '5347'")(0)("StrategyPercentage")))
     End Sub
 
+    ' PORTFOLIO > Setting > Strategy Wizard: a model holding a fractional target percentage shows the
+    ' cash balance left at its full value (100 - 50 - 25.5 = 24.5), as the grid footer sums it.
+    <Fact>
+    Public Sub StrategyWizardShowsTheCashBalanceOfAFractionalTargetPercentage()
+        SignIn()
+        Dim model As String = "MODEL" & DateTime.Now.ToString("HHmmssfff")
+        AppServer.Store.Insert("aaAAAStrategyStockSdf", "qStrategyCode", model, "qStockCode", "1155", "StrategyPercentage", 50D, "KeyInBy", "admin", "KeyInDate", #2026-01-02#)
+        AppServer.Store.Insert("aaAAAStrategyStockSdf", "qStrategyCode", model, "qStockCode", "5347", "StrategyPercentage", 25.5D, "KeyInBy", "admin", "KeyInDate", #2026-01-02#)
+        Dim wizard As New ObreRo.FormStrategyWizard(model, "Fractional Model")
+        Dim cashText As String = Nothing
+        OpenDialog(wizard, Sub() cashText = Find(Of LabelControl)(wizard, "LblCashBalance").Text)
+        Assert.Equal("Cash Balance: 24.5%", cashText)
+    End Sub
+
 End Class

@@ -426,4 +426,29 @@ Public Class ScreensOfPiece3BondTests
         Assert.Equal({"SecurityType", "SecurityType"}, trail)
         Assert.Equal({MYLanguage.Str_DuplicateFunctionOnlyEQTBndCshDev}, Messages.ToArray())
     End Sub
+
+    ' A new code typed with a space after it: the equity row is linked under the code the security is
+    ' saved with.
+    <Fact>
+    Public Sub StockSecurityWizardLinksADuplicatedEquityUnderTheTrimmedNewCode()
+        SignIn()
+        Dim frm As New FormStockWizard
+        Dim newCode As String = "DUQ" & DateTime.Now.ToString("HHmmssfff")
+        OpenDialog(frm, Sub()
+                            Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(frm, "Wizard")
+                            Find(Of RadioGroup)(frm, "RadioGrpStep1").SelectedIndex = 4
+                            Find(Of RadioGroup)(frm, "RadioGrpMode").SelectedIndex = 2
+                            Find(Of FendarenControls.FendarenLookUpEdit)(frm, "CmbStockCode").SetMyValue("H19FEQ1")
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            Find(Of TextEdit)(frm, "TxtDupNewCode").Text = newCode & " "
+                            Find(Of TextEdit)(frm, "TxtDupNewName").Text = "Sample Plantation Rights"
+                            Find(Of TextEdit)(frm, "TxtDupNewDesc").Text = "Rights of the sample plantation"
+                            WizardButton(wizard, wizard.NextText).PerformClick()
+                            WizardButton(wizard, wizard.FinishText).PerformClick()
+                        End Sub)
+        Assert.Contains(MYLanguage.Str_EqtSuccessfulSaved, Messages)
+        Dim saved As DataRow = AppServer.Store.Table("aaAAASecuritySdf").Select().Single(Function(r) Convert.ToString(r("qStockCode")) = newCode)
+        Assert.Equal(newCode, Convert.ToString(saved("qEqtLink")))
+        Assert.Single(AppServer.Store.Table("aaEqtSecurityPdf").Select().Where(Function(r) Convert.ToString(r("qEqtLink")) = newCode))
+    End Sub
 End Class

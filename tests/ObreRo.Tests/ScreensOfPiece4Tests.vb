@@ -781,4 +781,24 @@ Public Class ScreensOfPiece4Tests
                            End Sub)
         Assert.Equal("A", CStr(AppServer.Store.Table("FoEqtPositionTrn").Select("qStkTrnID = 'STKC3182S1'").Single()("Uploaded")))
     End Sub
+
+    <Fact>
+    Public Sub IssuerWithoutARatingOpensInItsDialogForEditing()
+        SignIn()
+        Dim code As String = "ISSNR" & Guid.NewGuid().ToString("N").Substring(0, 4)
+        AppServer.Store.Insert("aaAAAIssuerSdf", "qIssuerCode", code, "IssuerName", "Unrated Issuer", "qIssuerGrpCode", "GOV", "ShareholdersFund", 0)
+        Dim shownName As String = Nothing
+        Try
+            Dim screen As New UCIssuerList
+            OpenTab(screen, "Issuer List", Sub()
+                                               Dim grid As GridView = screen.GridUC1._GridView
+                                               grid.FocusedRowHandle = FindRow(grid, "qIssuerCode", code)
+                                               WhenShown(Of FormIssuerGroupCode)(Sub(f) shownName = CStr(Find(Of TextEdit)(f, "txtIssuerName").EditValue))
+                                               screen.GridUC1.ToolStripButton3.PerformClick()
+                                           End Sub)
+        Finally
+            AppServer.Store.Delete("aaAAAIssuerSdf", "qIssuerCode", code)
+        End Try
+        Assert.Equal("Unrated Issuer", shownName)
+    End Sub
 End Class

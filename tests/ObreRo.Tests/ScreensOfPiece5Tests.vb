@@ -887,4 +887,74 @@ Public Class ScreensOfPiece5Tests
                     Assert.Equal(115000D, CDec(view.GetRowCellValue(ids.IndexOf("P5PLC04"), "CashLeft")))
                 End Sub)
     End Sub
+
+    ' REPORT > User Report: a report whose template asks a yes/no parameter, double-clicked, asks for it
+    ' with a check box holding the template's unticked value, beside its other parameters.
+    <Fact>
+    Public Sub UserReportAsksItsYesNoParameterWithACheckBox()
+        SignIn()
+        Dim name As String = "UDR_CHK" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("aaAAARptWizardTemplateSave", "vaRptName", name, "vaRptTitle", "Settled Cash", "qRptType", "CASH", "nvTableName", "pRptDailyCashBalance", "nvDisplay", "qFundCode|StockCurrency|AmountSC",
+                               "UDParamList", "Settled,Settled only|AsAt,As at", "UDParamControl", "CHECKBOX|DATEPICKER", "UDParamDefVal", "Y~N|", "UDParamTag", "|")
+        Dim asked As String = Nothing
+        Try
+            OpenTab(New UCRRUserReportViewer, "User Defined Report",
+                    Sub()
+                        Dim treeSdf As TreeView = Find(Of TreeView)(Application.OpenForms.OfType(Of FormRadarPortFolioMain)().Last(), "TreeSDF")
+                        Dim node As TreeNode = treeSdf.Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)()).First(Function(n) CStr(n.Tag) = name)
+                        WhenShown(Of FormRRAutoParam)(Sub(f)
+                                                          Dim settled = Find(Of DevExpress.XtraEditors.CheckEdit)(f, "Settled")
+                                                          asked = String.Join("|", settled.Checked, settled.EditValue, Find(Of DevExpress.XtraEditors.DateEdit)(f, "AsAt") IsNot Nothing)
+                                                      End Sub)
+                        DoubleClickNode(treeSdf, node)
+                    End Sub)
+        Finally
+            AppServer.Store.Delete("aaAAARptWizardTemplateSave", "vaRptName", name)
+        End Try
+        Assert.Empty(Messages)
+        Assert.Equal("False|N|True", asked)
+    End Sub
+
+    ' REPORT > Settings > Widget: the types come from the server unsorted (one whose description sorts
+    ' first comes last) and another is added on the server while the window is open; the widget ticked
+    ' is stored under its own type.
+    <Fact>
+    Public Sub WidgetSettingStoresTheTypeOfTheTickedWidgetWhateverTheOrderTheTypesComeIn()
+        SignIn()
+        Dim types As DataTable = AppServer.Store.Table("_RptWidgetType")
+        Dim widgets As DataTable = AppServer.Store.Table("_RptWidgetUser")
+        Dim before As Object()() = StoreRows("_RptWidgetUser", "U_ID", "admin").Select(Function(r) r.ItemArray).ToArray()
+        Dim alerts As DataRow = types.Rows.Add()
+        alerts("qWidgetType") = "ALERTS"
+        alerts("vaDesc") = "Alerts"
+        types.AcceptChanges()
+        Dim news As DataRow = Nothing
+        Dim saved As String() = Nothing
+        Try
+            Dim frm As New FormWidgetSetting
+            OpenDialog(frm, Sub()
+                                Dim list As CheckedListBox = Find(Of CheckedListBox)(frm, "ChkWidget")
+                                For i As Integer = 0 To list.Items.Count - 1
+                                    list.SetItemChecked(i, list.Items(i).ToString() = "Alerts")
+                                Next
+                                news = types.Rows.Add()
+                                news("qWidgetType") = "NEWS"
+                                news("vaDesc") = "News"
+                                types.AcceptChanges()
+                                Press(frm, "btnSave")
+                            End Sub)
+            saved = StoreRows("_RptWidgetUser", "U_ID", "admin").Select(Function(r) CStr(r("qWidgetType"))).ToArray()
+        Finally
+            types.Rows.Remove(alerts)
+            If news IsNot Nothing Then types.Rows.Remove(news)
+            For Each row As DataRow In StoreRows("_RptWidgetUser", "U_ID", "admin")
+                widgets.Rows.Remove(row)
+            Next
+            For Each values As Object() In before
+                widgets.Rows.Add(values)
+            Next
+            widgets.AcceptChanges()
+        End Try
+        Assert.Equal({"ALERTS"}, saved)
+    End Sub
 End Class

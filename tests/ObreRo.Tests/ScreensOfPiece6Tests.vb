@@ -1330,4 +1330,78 @@ Public Class ScreensOfPiece6Tests
             AppServer.Store.Delete("aaAAAIssueSizeSdf", "qStockCode", "5347", "HistoryDate", added)
         End Try
     End Sub
+
+    ' Loan > Application: New typed with the code of an application already stored is refused and
+    ' stays open; the stored application keeps its amount.
+    <Fact>
+    Public Sub LoanApplicationWithAStoredCodeIsRefusedAndTheStoredOneKept()
+        SignIn()
+        Dim before As DataRow = AppServer.Store.Table("BoLonApplicationSdf").Select("qLoanAccCode = 'LOANAP98'")(0)
+        Dim amount As Decimal = CDec(before("ProposedLoanAmt"))
+        Dim stillOpen As Boolean = False
+        Dim frm As New FormRLApplicationSdf
+        OpenDialog(frm, Sub()
+                            frm.txtLoanAccCode.Text = "LOANAP98"
+                            frm.cmbLoanPurpose.SelectedIndex = 0
+                            frm.cmbLoanType.SelectedIndex = 1
+                            frm.cmbLoanNature.SelectedIndex = 0
+                            frm.cmbCurrCode.SetMyValue("MYR")
+                            frm.calcProposeAmt.Value = amount + 2500000D
+                            frm.cmbBorrower.SetMyValue("BORROW01")
+                            frm.cmbIntBasis.SelectedIndex = 2
+                            frm.calcBasisPtSpread.Value = 25D
+                            frm.txtAmortisationPeriod.Text = "36"
+                            frm.txtRoundDecPoint.Text = "2"
+                            frm.cmbRoundOption.SelectedIndex = 1
+                            frm.cmbHoldingBasis.SelectedIndex = 1
+                            frm.cmbLoanCallable.SelectedIndex = 0
+                            frm.cmbCountryCal.SetMyValue("MY")
+                            frm.cmbCollateral.SelectedIndex = 0
+                            frm.btnSave.PerformClick()
+                            stillOpen = frm.Visible
+                        End Sub)
+        Assert.True(stillOpen)
+        Dim after As DataRow = Assert.Single(AppServer.Store.Table("BoLonApplicationSdf").Select("qLoanAccCode = 'LOANAP98'"))
+        Assert.Equal(amount, CDec(after("ProposedLoanAmt")))
+    End Sub
+
+    ' Loan > Application: an application saved with loan type Other and text holding a hyphen shows
+    ' the text whole when opened again, on the application form and on the approval form.
+    <Fact>
+    Public Sub LoanApplicationOfOtherTypeShowsItsHyphenatedTextWhole()
+        SignIn()
+        Dim code As String = "LH" & DateTime.Now.ToString("HHmmssfff")
+        Dim frm As New FormRLApplicationSdf
+        OpenDialog(frm, Sub()
+                            frm.txtLoanAccCode.Text = code
+                            frm.cmbLoanPurpose.SelectedIndex = 0
+                            frm.cmbLoanType.SelectedIndex = 2
+                            frm.txtOthLoanType.Text = "Sukuk-linked term"
+                            frm.cmbLoanNature.SelectedIndex = 0
+                            frm.cmbCurrCode.SetMyValue("MYR")
+                            frm.calcProposeAmt.Value = 2500000D
+                            frm.cmbBorrower.SetMyValue("BORROW01")
+                            frm.cmbIntBasis.SelectedIndex = 2
+                            frm.calcBasisPtSpread.Value = 25D
+                            frm.txtAmortisationPeriod.Text = "36"
+                            frm.txtRoundDecPoint.Text = "2"
+                            frm.cmbRoundOption.SelectedIndex = 1
+                            frm.cmbHoldingBasis.SelectedIndex = 1
+                            frm.cmbLoanCallable.SelectedIndex = 0
+                            frm.cmbCountryCal.SetMyValue("MY")
+                            frm.cmbCollateral.SelectedIndex = 0
+                            frm.btnSave.PerformClick()
+                        End Sub)
+        Dim onApplication As String = Nothing, onApproval As String = Nothing
+        Dim again As New FormRLApplicationSdf
+        again.SetLoanAccCode(code)
+        again.Initialise()
+        OpenDialog(again, Sub() onApplication = again.txtOthLoanType.Text)
+        Dim approval As New FormRLAppApproval
+        approval.SetLoanAccCode(code, "N")
+        OpenDialog(approval, Sub() onApproval = approval.txtOthLoanType.Text)
+        Assert.Equal("Other-Sukuk-linked term", CStr(AppServer.Store.Table("BoLonApplicationSdf").Select("qLoanAccCode = '" & code & "'")(0)("LoanType")))
+        Assert.Equal("Sukuk-linked term", onApplication)
+        Assert.Equal("Sukuk-linked term", onApproval)
+    End Sub
 End Class

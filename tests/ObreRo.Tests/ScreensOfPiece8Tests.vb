@@ -931,6 +931,37 @@ Public Class ScreensOfPiece8Tests
         Assert.Equal("Pending", takenBack)
     End Sub
 
+    ' The scripts not yet in the sequence show the process type they belong to in the Root Script ID
+    ' column, not their own script ID.
+    <Fact>
+    Public Sub ProcessSequenceShowsTheRootScriptOfTheScriptsNotYetSelected()
+        SignIn()
+        Dim frmTemp As New FormRAGProcessSequenceSDF
+        Dim rootScripts As List(Of String) = Nothing
+        Dialog(frmTemp, Sub()
+                            Find(Of ComboBoxEdit)(frmTemp, "cmbProcessTypeID").EditValue = "EOM"
+                            rootScripts = ShownIn(ViewOf(frmTemp, "gcScriptList"), "gccRootScriptID")
+                        End Sub)
+        Assert.NotEmpty(rootScripts)
+        Assert.All(rootScripts, Sub(root) Assert.Equal("EOM", root))
+    End Sub
+
+    ' AGENCY > Agent Payment: a payment's tax amount cleared in the summary leaves its net payable
+    ' equal to its gross.
+    <Fact>
+    Public Sub AgentPaymentWithItsTaxAmountClearedPaysTheGross()
+        SignIn()
+        Dim ucTemp As New UcRAGAgentPayment
+        Dim gross As Object = Nothing, net As Object = Nothing
+        Tab(ucTemp, "Agent Payment", Sub()
+                                          Dim view = CType(Find(Of GridControl)(ucTemp, "gcAgentCommSum").MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+                                          view.SetRowCellValue(0, "TaxAmt", DBNull.Value)
+                                          gross = view.GetRowCellValue(0, "GrossAmtPayable")
+                                          net = view.GetRowCellValue(0, "NetAmtPayable")
+                                      End Sub)
+        Assert.Equal(CDec(gross), CDec(net))
+    End Sub
+
     ' ---- helpers ----
 
     Private Shared m_Failure As Exception

@@ -281,4 +281,69 @@ Public Class ServerOperationsCTests
         Assert.Equal({"AGT01"}, after)
     End Sub
 
+    ' EQUITY > Order (multi fund) > Pool Order > Withdrawal: a partial withdrawal with no holding ticked
+    ' generates nothing and keeps the withdrawal orders the fund has, without asking to overwrite them.
+    <Fact>
+    Public Sub PartialWithdrawalWithNoHoldingTickedKeepsTheFundsOrders()
+        SignIn()
+        Dim fund As String = Unique("WF"), stock As String = Unique("WS")
+        AppServer.Store.Insert("BoAAAPositionMstHst", "qMasterID", "M" & fund, "qFundCode", fund, "qStockCode", stock, "qProductType", "EQT", "HistoryDate", New Date(2026, 12, 8), "UnitFaceValue", 1000, "CostSC", 2000)
+        AppServer.Store.Insert("aaAAAPriceSdf", "PriceDate", New Date(2026, 12, 8), "qStockCode", stock, "Price", 2.5)
+        Dim orders = Function() AppServer.Store.Table("RTCOrderList").Select().Where(Function(r) Convert.ToString(r("qFundCode")) = fund).ToArray()
+        Dim generated As Integer = -1
+        Dim withdrawal As New ObreRo.FormRSFundWithdrawal
+        OpenDialog(withdrawal, Sub()
+                                   Find(Of FendarenControls.FendarenLookUpEdit)(withdrawal, "CmbFundCode").SetMyValue(fund)
+                                   Press(withdrawal, "BtnWithdraw")
+                                   generated = orders().Length
+                                   Find(Of RadioGroup)(withdrawal, "RgWithdrawal").SelectedIndex = 1
+                                   Answers.Enqueue(DialogResult.Yes)
+                                   Press(withdrawal, "BtnWithdraw")
+                               End Sub)
+        Dim kept As Integer = orders().Length
+        For Each order As DataRow In orders()
+            order.Table.Rows.Remove(order)
+        Next
+        For Each line As DataRow In AppServer.Store.Table("PoolOrderSummary").Select("qStockCode = '" & stock & "'")
+            line.Table.Rows.Remove(line)
+        Next
+        Assert.Equal(1, generated)
+        Assert.Equal(1, kept)
+        Assert.Equal({"Withdrawal Order(s) Generated."}, Messages.ToArray())
+    End Sub
+
+    ' EQUITY > Corporate Event Declaration > announcements listed sorted by reference, last first, so
+    ' the one read last is listed first: the one ticked in the Delete column is the only one deleted.
+    <Fact>
+    Public Sub UndeclaredAnnouncementTickedInASortedListIsTheOnlyOneDeleted()
+        SignIn()
+        Dim kept As String = Unique("ANN"), ticked As String = Unique("ZANN")
+        For Each id As String In {kept, ticked}
+            AppServer.Store.Insert("BoEqtEvtDecTmp", "qEvtID", id, "qStockCode", "1155", "ExDate", Date.Today, "DeclareDate", Date.Today, "PayDate", Date.Today, "Description", "Interim dividend")
+        Next
+        Dim before As List(Of String) = Nothing, after As List(Of String) = Nothing
+        Dim uc As New ObreRo.UcRPCorpEvtDeclaration
+        OpenTab(uc, "Corporate Event Declaration Screen", Sub()
+                                                              WhenShown(Of ObreRo.FormUnDeclareCorpEvt)(
+                                                                  Sub(window)
+                                                                      Dim grid = Find(Of GridControl)(window, "GridUnDecCorpEvt")
+                                                                      Dim view As GridView = CType(grid.MainView, GridView)
+                                                                      before = ListedIn(grid, "qEvtID")
+                                                                      view.Columns("qEvtID").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                                                      Dim handle As Integer = Enumerable.Range(0, view.RowCount).First(Function(h) CStr(view.GetRowCellValue(h, "qEvtID")) = ticked)
+                                                                      view.FocusedRowHandle = handle
+                                                                      ' the user's tick in the Delete column of that row
+                                                                      Dim table As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+                                                                      table(table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TypeOf c.Tag Is DevExpress.XtraGrid.Columns.GridColumn AndAlso CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = "Delete").Index, handle).Value = True
+                                                                      Application.DoEvents()
+                                                                      Answers.Enqueue(DialogResult.OK)
+                                                                      Press(window, "BtnCorpDelete")
+                                                                      after = ListedIn(grid, "qEvtID")
+                                                                  End Sub)
+                                                              Press(uc, "BtnAnn")
+                                                          End Sub)
+        Assert.Contains(kept, after)
+        Assert.Equal(before.Where(Function(id) id <> ticked).OrderBy(Function(id) id), after.OrderBy(Function(id) id))
+    End Sub
+
 End Class

@@ -421,4 +421,35 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal("FUND_CODE;NAV;VALDT;", fmsHeading)
     End Sub
 
+    ' REPORT > Third Party Upload File: a procedure whose parameter is a plain text box, with no look-up
+    ' or auto value, shows that box holding its default value.
+    <Fact>
+    Public Sub ThirdPartyUploadFileShowsAPlainTextParameterWithItsDefault()
+        SignIn()
+        Dim settings As DataTable = AppServer.Store.Table("aaAAARptUserRptProcSetting")
+        Dim proc As DataRow = settings.Rows.Add()
+        proc("qProcName") = "S7PrefixFile"
+        proc("Type") = "E"
+        proc("FileType") = "CSV"
+        proc("Template") = "0"
+        proc("TemplatePath") = "//PREFIXLIST|@Prefix"
+        proc("Param") = "@Prefix"
+        proc("AutoValue") = ""
+        proc("CaptionValue") = "Fund Prefix"
+        proc("DefValue") = "D"
+        proc("vaExternalLink") = "select qFundCode, FundName from aaAAAFundSdf where FundPrefix = @Prefix"
+        settings.AcceptChanges()
+        Dim shown As Object = Nothing
+        Try
+            Dim frm As New ObreRo.Form3rdUploadFileGeneration
+            OpenDialog(frm, Sub()
+                                frm.cmbProcName.SetMyValue("S7PrefixFile")
+                                shown = Find(Of DevExpress.XtraEditors.TextEdit)(frm, "@Prefix")?.EditValue
+                            End Sub)
+        Finally
+            settings.Rows.Remove(proc)
+        End Try
+        Assert.Empty(Messages)
+        Assert.Equal("D", Convert.ToString(shown))
+    End Sub
 End Class
