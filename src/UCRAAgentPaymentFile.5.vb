@@ -40,11 +40,12 @@ Partial Public Class UCRAAgentPaymentFile
                         ' A row produces Ceiling(Amount / 10,000,000) records, e.g. 25,000,000
                         ' gives 3. If they would push the file past 99, the file is closed and the
                         ' whole row goes to the next one, so a row's records never span two files.
-                        If CInt(Math.Ceiling(Abs(CDbl(dtPrint(i)("Amount"))) / 10000000)) > 99 Then
+                        Dim iRecords As Integer = CInt(Math.Ceiling(Abs(CDbl(dtPrint(i)("Amount"))) / 10000000))
+                        If iRecords > 99 Then
                             MessageBox.Show("An amount is too large to print in one file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Return False
                         End If
-                        If CInt(Math.Ceiling(Abs(CDbl(dtPrint(i)("Amount"))) / 10000000)) + printCount > 99 Then
+                        If iRecords + printCount > 99 Then
                             sw.Write("99|" + printCount.ToString + "|" + tAmount.ToString("F2") + "|" + CStr(tHashValue) + "|||||||||||||||||||||||||")
                             sw.Write(sw.NewLine)
                             ' startIndex = i, not i + 1, because this row has not been written
