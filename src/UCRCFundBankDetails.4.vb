@@ -32,10 +32,11 @@ Partial Public Class UCRCFundBankDetails
                         ' Switches the grid into print appearance. It is switched back after the
                         ' export below.
                         SetGridColor(True)
+                        Try
                         Dim pdfFullPath As String = saveFileDialog.FileName
 
-                        Dim ps = New PrintingSystem()
-                        Dim composite = New CompositeLink(ps)
+                        Using ps As New PrintingSystem()
+                        Using composite As New CompositeLink(ps)
                         Dim report As New DevExpress.XtraReports.UI.XtraReport()
 
                         Dim printableLink = New PrintableComponentLink(ps) With {
@@ -62,7 +63,11 @@ Partial Public Class UCRCFundBankDetails
                         }
 
                         composite.ExportToPdf(pdfFullPath, options)
+                        End Using
+                        End Using
+                        Finally
                         SetGridColor(False)
+                        End Try
                     End If
                 End Using
 
@@ -80,8 +85,8 @@ Partial Public Class UCRCFundBankDetails
                 Dim dtsort As DataTable = sortdc.ToTable()
 
                 If dtsort.Rows.Count > 0 Then
-                    Dim obj_ExcelApp As Excel.Application
-                    Dim obj_ExcelBook As Excel._Workbook
+                    Dim obj_ExcelApp As Excel.Application = Nothing
+                    Dim obj_ExcelBook As Excel._Workbook = Nothing
                     Dim ErrMsg As String = ""
 
                     Dim v_sFile As String = FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & "Radar_Cash_Cash_Flow_Details.xls"
@@ -93,6 +98,7 @@ Partial Public Class UCRCFundBankDetails
                         Exit Sub
                     End If
 
+                    Try
                     obj_ExcelApp = New Excel.Application
                     obj_ExcelBook = obj_ExcelApp.Workbooks.Open(v_sFile)
 
@@ -189,6 +195,17 @@ Partial Public Class UCRCFundBankDetails
                     End If
 
                     obj_ExcelApp.Calculate()
+                    Catch
+                        If obj_ExcelBook IsNot Nothing Then
+                            obj_ExcelBook.Close(False)
+                            releaseObject(obj_ExcelBook)
+                        End If
+                        If obj_ExcelApp IsNot Nothing Then
+                            obj_ExcelApp.Quit()
+                            releaseObject(obj_ExcelApp)
+                        End If
+                        Throw
+                    End Try
                     ' The filled workbook is left open for the user. It is never saved here.
                     obj_ExcelApp.Visible = True
                     obj_ExcelApp.WindowState = Excel.XlWindowState.xlMaximized
