@@ -111,6 +111,9 @@ Partial Public Class UCRCFundBankDetails
                     End If
                     DtResult(i)("CashAvailable") = DtResult(i)("AdditionalCash") + DtResult(i)("CapitalInOut") + DtResult(i)("EffectiveBankBalance") + DtResult(i)("InFlow") + DtResult(i)("OutFlow")
                     ApplyProjectionTotals(DtResult(i), mapProjection, DtResult(i).qFundCode)
+                    If DBNull.Value.Equals(DtResult(i)("CreditLimit")) Then
+                        DtResult(i)("CreditLimit") = GetFundInfoValue(mapFundInfo, DtResult(i).qFundCode, "CreditLimit", 0)
+                    End If
 
                     ' For cap type 3, each CreditLimit 0 fund has its whole CashAvailable moved
                     ' out through CapitalInOut, so its CashAvailable ends at 0, and the amounts
@@ -161,10 +164,9 @@ Partial Public Class UCRCFundBankDetails
                     lblNewEdit.Text = MYLanguage.Lbl_CashFlowDisplayOld
                     Dim FoundStr As New FendarenServiceRef.RS_CashService.DsProCshFo._FoCshBankDetailDataTable
                     FoundStr = FendarenServiceRef.FendarenServices.CashService.GetFoCshBankDetail("%%", CmbCurrency.Text)
-                    ' Reset so that the sweep total is rebuilt only from rows recomputed with
-                    ' saved adjustments. The pass below then hands that total to CreditLimit 1
-                    ' rows.
-                    dblTotalCashAvail = 0
+                    ' The sweep total keeps amounts from funds without saved adjustments; each
+                    ' recomputed row first takes back its earlier amount. The pass below then
+                    ' hands that total to CreditLimit 1 rows.
                     If FoundStr.Rows.Count > 0 Then
                         For i As Integer = 0 To FoundStr.Rows.Count - 1
                             Dim bExisted As Boolean = False
@@ -194,6 +196,9 @@ Partial Public Class UCRCFundBankDetails
                                 ' Under cap type 3, saved CapitalInOut is ignored for CreditLimit
                                 ' 0 and 1. Those values are recomputed by the sweep, here for 0
                                 ' and in the final pass for 1.
+                                If iInsuranceCapType = 3 And DrResult("CreditLimit") = 0 Then
+                                    dblTotalCashAvail = dblTotalCashAvail + DrResult("CapitalInOut")
+                                End If
                                 If DrResult("CreditLimit") < 2 And iInsuranceCapType = 3 Then
                                     DrResult("CapitalInOut") = 0
                                 Else
@@ -214,7 +219,7 @@ Partial Public Class UCRCFundBankDetails
                                     dblTotalCashAvail = DrResult("CashAvailable") + dblTotalCashAvail
                                     DrResult("CashAvailable") = DrResult("AdditionalCash") + DrResult("CapitalInOut") + DrResult("EffectiveBankBalance") + DrResult("InFlow") + DrResult("OutFlow")
                                 End If
-                                DrResult("CPTT") = DrResult("CPT1") + DrResult("CPT2") + DrResult("CPT3") + DrResult("CashAvailable")
+                                DrResult("CPTT") = DrResult("CPT1") + DrResult("CPT2") + DrResult("CPT3") + DrResult("CashAvailable") + DrResult("Unsettle")
                                 bExisted = True
                             End If
                             ' A saved fund missing from the fresh result is appended using its
@@ -253,8 +258,10 @@ Partial Public Class UCRCFundBankDetails
                 ' total set in the second pass.
                 For i As Integer = 0 To DtResult.Rows.Count - 1
                     If iInsuranceCapType = 3 And DtResult(i)("CreditLimit") = 1 Then
+                        DtResult(i)("CPTT") = DtResult(i)("CPTT") - DtResult(i)("CashAvailable")
                         DtResult(i)("CapitalInOut") = dblTotalCashAvail
                         DtResult(i)("CashAvailable") = DtResult(i)("AdditionalCash") + DtResult(i)("CapitalInOut") + DtResult(i)("EffectiveBankBalance") + DtResult(i)("InFlow") + DtResult(i)("OutFlow")
+                        DtResult(i)("CPTT") = DtResult(i)("CPTT") + DtResult(i)("CashAvailable")
                     End If
                 Next
                 GCBank.Enabled = True
