@@ -71,10 +71,12 @@ Partial Public Class UCRCFundBankDetails
                 'Sum up all the Capital Injection/Withdrawal
 
                 For index As Integer = 0 To dtTable.Rows.Count - 1 Step 1
-                    ' CapitalInOut is reset before the sweep so that CashAvailable excludes any
-                    ' earlier movement; without this, each recalculation would add to the last
-                    ' one.
-                    dtTable(index)("CapitalInOut") = 0
+                    ' For CreditLimit 0 and 1, CapitalInOut is reset before the sweep so that
+                    ' CashAvailable excludes any earlier movement; without this, each
+                    ' recalculation would add to the last one.
+                    If dtTable(index)("CreditLimit") < 2 Then
+                        dtTable(index)("CapitalInOut") = 0
+                    End If
                     dtTable(index)("CashAvailable") = dtTable(index)("AdditionalCash") + dtTable(index)("CapitalInOut") + _
                                        dtTable(index)("EffectiveBankBalance") + dtTable(index)("InFlow") + dtTable(index)("OutFlow")
                     If dtTable(index)("CreditLimit") = 0 Then
@@ -88,6 +90,7 @@ Partial Public Class UCRCFundBankDetails
                         dtTable(index)("CashAvailable") = dtTable(index)("AdditionalCash") + dtTable(index)("CapitalInOut") + _
                                                           dtTable(index)("EffectiveBankBalance") + dtTable(index)("InFlow") + dtTable(index)("OutFlow")
                     End If
+                    dtTable(index)("CPTT") = dtTable(index)("CPT1") + dtTable(index)("CPT2") + dtTable(index)("CPT3") + dtTable(index)("CashAvailable")
                 Next
 
                 'Put all Capital Injection/Withdrawal in the account with CreditLimit = 1
@@ -99,6 +102,7 @@ Partial Public Class UCRCFundBankDetails
 
                         dtTable(index)("CashAvailable") = dtTable(index)("AdditionalCash") + dtTable(index)("CapitalInOut") + _
                                                         dtTable(index)("EffectiveBankBalance") + dtTable(index)("InFlow") + dtTable(index)("OutFlow")
+                        dtTable(index)("CPTT") = dtTable(index)("CPT1") + dtTable(index)("CPT2") + dtTable(index)("CPT3") + dtTable(index)("CashAvailable")
                     End If
                 Next
 

@@ -303,16 +303,19 @@ Public Class UCRCFundBankDetailsNorrotor
             If bAutoCapInjWith = True And iInsuranceCapType = 3 Then
                 'Every Fund in withdrawn
                 For i = 0 To v_downloadResult.Rows.Count - 1
-                    ' CapitalInOut is reset before CashAvailable is recomputed, so the fund's own
-                    ' cash is measured without its earlier sweep. Without the reset, each edit
-                    ' would stack the previous capital onto the new total.
-                    v_downloadResult(i)("CapitalInOut") = 0
+                    ' For CreditLimit 0 and 1 funds, CapitalInOut is reset before CashAvailable is
+                    ' recomputed, so the fund's own cash is measured without its earlier sweep.
+                    ' Without the reset, each edit would stack the previous capital onto the new total.
+                    If v_downloadResult(i)("CreditLimit") < 2 Then
+                        v_downloadResult(i)("CapitalInOut") = 0
+                    End If
                     v_downloadResult(i)("CashAvailable") = v_downloadResult(i)("AdditionalCash") + v_downloadResult(i)("CapitalInOut") + v_downloadResult(i)("EffectiveBankBalance") + v_downloadResult(i)("InFlow") + v_downloadResult(i)("OutFlow")
                     If v_downloadResult(i)("CreditLimit") = 0 Then
                         v_downloadResult(i)("CapitalInOut") = -v_downloadResult(i)("CashAvailable")
                         dEffectiveBankBalance = v_downloadResult(i)("CashAvailable") + dEffectiveBankBalance
                         v_downloadResult(i)("CashAvailable") = v_downloadResult(i)("AdditionalCash") + v_downloadResult(i)("CapitalInOut") + v_downloadResult(i)("EffectiveBankBalance") + v_downloadResult(i)("InFlow") + v_downloadResult(i)("OutFlow")
                     End If
+                    v_downloadResult(i)("CPTT") = v_downloadResult(i)("CPT1") + v_downloadResult(i)("CPT2") + v_downloadResult(i)("CPT3") + v_downloadResult(i)("CashAvailable")
                 Next
 
                 'Every Fund in Capital injection sum up, the negative value to the positive and update the limit out fund 
@@ -322,6 +325,7 @@ Public Class UCRCFundBankDetailsNorrotor
                     If v_downloadResult(i)("CreditLimit") = 1 Then
                         v_downloadResult(i)("CapitalInOut") = dEffectiveBankBalance
                         v_downloadResult(i)("CashAvailable") = v_downloadResult(i)("AdditionalCash") + v_downloadResult(i)("CapitalInOut") + v_downloadResult(i)("EffectiveBankBalance") + v_downloadResult(i)("InFlow") + v_downloadResult(i)("OutFlow")
+                        v_downloadResult(i)("CPTT") = v_downloadResult(i)("CPT1") + v_downloadResult(i)("CPT2") + v_downloadResult(i)("CPT3") + v_downloadResult(i)("CashAvailable")
                     End If
                 Next
 
@@ -481,6 +485,7 @@ Public Class UCRCFundBankDetailsNorrotor
                 ' Print mode hides the Select column and whitens the input cells. The colours are
                 ' restored once the document is built, and the preview keeps the white cells.
                 SetGridColor(True)
+                Try
                 ' A fresh PrintingSystem replaces the designer one, so these page settings apply
                 ' and the designer margins do not.
                 PrintingSystem1 = New DevExpress.XtraPrinting.PrintingSystem
@@ -496,7 +501,9 @@ Public Class UCRCFundBankDetailsNorrotor
                 ' AutoFitToPagesWidth = 1 scales all columns onto a single page width.
                 PrintingSystem1.Document.AutoFitToPagesWidth = 1
                 PrintableComponentLink1.ShowPreview()
+                Finally
                 SetGridColor(False)
+                End Try
             ElseIf PrintOption = 7 Then 'Excel
                 LoadGrid()
                 Dim oDT As DataTable = New DataTable
@@ -761,12 +768,15 @@ Public Class UCRCFundBankDetailsNorrotor
         ShowWaitForm(True)
         ' On failure, the service's message is shown and False is returned. The wait form is
         ' closed on both paths.
-        If Not FendarenServices.RadarCashService.ImportCFNorrotor(msg) Then
-            MessageBox.Show(msg, "", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Else
-            bResult = True
-        End If
-        ShowWaitForm(False)
+        Try
+            If Not FendarenServices.RadarCashService.ImportCFNorrotor(msg) Then
+                MessageBox.Show(msg, "", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Else
+                bResult = True
+            End If
+        Finally
+            ShowWaitForm(False)
+        End Try
 
         Return bResult
     End Function
@@ -853,6 +863,9 @@ Public Class UCRCFundBankDetailsNorrotor
                     ' CapitalInOut becomes minus its available cash, and that cash goes into
                     ' iInsuranceCapAvailable. For example, cash of 300 gives CapitalInOut -300 and
                     ' CashAvailable 0.
+                    If DBNull.Value.Equals(v_downloadResult(i)("CreditLimit")) Then
+                        v_downloadResult(i)("CreditLimit") = FendarenServices.UtilityService.GetDesc("CreditLimit", "aaAAAFundSdf", "qFundCode", v_downloadResult(i).qFundCode)
+                    End If
                     If iInsuranceCapType = 3 And v_downloadResult(i)("CreditLimit") = 0 Then 'iInsuranceCapType = 3 ==Cash Bank
                         v_downloadResult(i)("CapitalInOut") = -v_downloadResult(i)("CashAvailable")
                         iInsuranceCapAvailable = v_downloadResult(i)("CashAvailable") + iInsuranceCapAvailable
@@ -880,10 +893,9 @@ Public Class UCRCFundBankDetailsNorrotor
                     Dim v_dsBankDetaill As New RS_CashService.DsProCshFo._FoCshBankDetailDataTable
 
                     v_dsBankDetaill = FendarenServices.CashService.GetFoCshBankDetail("%%", CmbCurrency.Text)
-                    ' The total is rebuilt from the saved figures. After this reset, only funds
-                    ' that have a saved row add to the sweep. Downloaded funds without a saved row
-                    ' no longer count toward what CreditLimit 1 funds receive.
-                    iInsuranceCapAvailable = 0
+                    ' A fund with a saved row has its downloaded share taken back out of the
+                    ' total below, and its saved figures are swept in instead. Downloaded funds
+                    ' without a saved row still count toward what CreditLimit 1 funds receive.
                     If v_dsBankDetaill.Rows.Count > 0 Then
                         For j As Integer = 0 To v_dsBankDetaill.Rows.Count - 1
                             Dim bFound As Boolean = False
@@ -910,6 +922,10 @@ Public Class UCRCFundBankDetailsNorrotor
                                         v_downloadResult(k)("ActualBankBalance") = 0
                                     End If
 
+                                    ' The earlier sweep of this fund is taken back out of the total.
+                                    If iInsuranceCapType = 3 And v_downloadResult(k)("CreditLimit") = 0 Then
+                                        iInsuranceCapAvailable = iInsuranceCapAvailable + v_downloadResult(k)("CapitalInOut")
+                                    End If
                                     ' On capital type 3, saved CapitalInOut is discarded for
                                     ' CreditLimit 0 and 1 funds. For CreditLimit 0 it is
                                     ' recomputed by the sweep just below, and for CreditLimit 1 by
@@ -993,6 +1009,7 @@ Public Class UCRCFundBankDetailsNorrotor
                     If iInsuranceCapType = 3 And v_downloadResult(p)("CreditLimit") = 1 Then 'iInsuranceCapType = 3 ==Cash Bank
                         v_downloadResult(p)("CapitalInOut") = iInsuranceCapAvailable
                         v_downloadResult(p)("CashAvailable") = v_downloadResult(p)("AdditionalCash") + v_downloadResult(p)("CapitalInOut") + v_downloadResult(p)("EffectiveBankBalance") + v_downloadResult(p)("InFlow") + v_downloadResult(p)("OutFlow")
+                        v_downloadResult(p)("CPTT") = v_downloadResult(p)("CPT1") + v_downloadResult(p)("CPT2") + v_downloadResult(p)("CPT3") + v_downloadResult(p)("CashAvailable")
                     End If
                 Next
                 GCBank.Enabled = True
