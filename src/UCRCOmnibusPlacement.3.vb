@@ -15,8 +15,8 @@ Partial Public Class UCRCOmnibusPlacement
         Dim strPortCode As String
 
         ' An empty selection passes Nothing rather than an empty string as the portfolio code.
-        If CmbFI.SelectedText.Length > 0 Then
-            strPortCode = CmbFI.SelectedText
+        If CmbFI.Text.Length > 0 Then
+            strPortCode = CmbFI.Text
         Else
             strPortCode = Nothing
         End If
@@ -201,7 +201,7 @@ Partial Public Class UCRCOmnibusPlacement
             For i = 0 To e.RowHandle
                 If e.Value = view.GetRowCellValue(i, "PaymentEntity") Then
                     view.SetRowCellValue(e.RowHandle, "TotalCashAvailable", view.GetRowCellValue(i, "CashLeft"))
-                    view.SetRowCellValue(e.RowHandle, "CashLeft", view.GetRowCellValue(e.RowHandle, "TotalCashAvailable"))
+                    view.SetRowCellValue(e.RowHandle, "CashLeft", view.GetRowCellValue(e.RowHandle, "TotalCashAvailable") - view.GetRowCellValue(e.RowHandle, "Total"))
                 End If
             Next
 
