@@ -82,10 +82,10 @@ Partial Public Class UCRCOmnibusPlacement
             dtCsh = RadarCashService.GetRCashSODCashAvailable("%%", 1, dtBizDate, UtilityService.GetCompanySetting("GlobalCurrency"))
             Dim total As Double = 0
 
-            ' The sum includes this row's own Total, because its fund code already holds the new
+            ' The sum leaves out this row's own Total, although its fund code already holds the new
             ' value.
             For i As Integer = 0 To View.RowCount - 1
-                If View.GetRowCellValue(i, "qFundCode") = e.Value Then
+                If i <> e.RowHandle AndAlso View.GetRowCellValue(i, "qFundCode") = e.Value Then
                     total += View.GetRowCellValue(i, "Total")
                 End If
 
@@ -93,7 +93,7 @@ Partial Public Class UCRCOmnibusPlacement
             Next
 
             For Lp As Integer = 0 To dtCsh.Rows.Count - 1
-                If IsDBNull(dtCsh(Lp).CashAvailable) Then dtCsh(Lp).CashAvailable = 0
+                If IsDBNull(dtCsh(Lp)("CashAvailable")) Then dtCsh(Lp).CashAvailable = 0
 
                 If dtCsh(Lp).qFundCode = View.GetRowCellValue(e.RowHandle, "qFundCode") Then
                     ' A newly picked fund is offered the cash not already taken by rows using that
@@ -284,7 +284,7 @@ Partial Public Class UCRCOmnibusPlacement
         ' figure is stored as 0.
         For Lp As Integer = 0 To dtCsh.Rows.Count - 1
             If dtCsh(Lp)("qFundCode") = dr("qFundCode") Then
-                If IsDBNull(dtCsh(Lp).CashAvailable) Then dtCsh(Lp).CashAvailable = 0
+                If IsDBNull(dtCsh(Lp)("CashAvailable")) Then dtCsh(Lp).CashAvailable = 0
                 dr("TotalCashAvailable") = dtCsh(Lp).CashAvailable
             End If
         Next
@@ -340,11 +340,11 @@ Partial Public Class UCRCOmnibusPlacement
         Dim count As Integer = 0
         Dim count1 As Integer = 0
         If v.FocusedColumn.FieldName = "Group" Then
-            If e.Value <> "" And v.GetRowCellValue(rowidx, "PaymentEntity") <> "-" Then
+            If e.Value <> "" And v.GetRowCellValue(rowidx, "PaymentEntity") <> "-" And v.GetRowCellValue(rowidx, "PaymentEntity") <> "" Then
                 For i As Integer = 0 To v.RowCount - 1
                     If i <> rowidx Then
                         ' A payment entity may use each group only once. Rows whose payment entity
-                        ' is "-" or whose group is empty are not checked. The edited row is
+                        ' is "-" or empty, or whose group is empty, are not checked. The edited row is
                         ' compared against the other rows using the pending value, not the stored
                         ' one.
                         If v.GetRowCellValue(i, "Group") = e.Value And v.GetRowCellValue(i, "PaymentEntity") = v.GetRowCellValue(rowidx, "PaymentEntity") Then
