@@ -386,10 +386,16 @@ Partial Public Class UCRCOmnibusPlacement
     End Sub
 
     Private Sub btnLoadAll_Click(sender As Object, e As EventArgs) Handles btnLoadAll.Click
-        ' The text converts implicitly to Integer, so non-numeric input throws before the grid is
-        ' rebound.
-        BalanceMultiple = txtBalance.Text
-        GridBinding()
+        Try
+            ' The text converts implicitly to Integer, so non-numeric input throws before the grid
+            ' is rebound and goes to the exception policy.
+            BalanceMultiple = txtBalance.Text
+            GridBinding()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
     End Sub
 
 #End Region
