@@ -73,7 +73,7 @@ Partial Public Class UCRCOmnibusPlacement
                                GridView2.GetRowCellValue(j, "Group") = PlacedTransDT(i).Item("Group") Then
                                 GridView2.SetRowCellValue(j, "Placed", True)
                                 GridView2.SetRowCellValue(j, "Breach", False)
-                            Else
+                            ElseIf i = 0 Then
                                 GridView2.SetRowCellValue(j, "Placed", False)
                             End If
                         Next
