@@ -118,7 +118,7 @@ Partial Public Class UCRCRptPrinting
         GvHdMaturityDate.Caption = MYLanguage.Col_MaturityDate
         GvHdTrustee.Caption = MYLanguage.Col_Trustee
         GvHdUTFlag.Caption = MYLanguage.Col_UTFlag
-        GvHdMoneyMarketType.Caption = MYLanguage.Col_UTFlag
+        GvHdMoneyMarketType.Caption = MYLanguage.Col_PlacementType
 
         btnLoadHolding.Text = MYLanguage.Btn_Load
         btnPrintHolding.Text = MYLanguage.Btn_Print
