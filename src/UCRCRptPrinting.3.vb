@@ -276,17 +276,18 @@ Partial Public Class UCRCRptPrinting
                 iPageFlag = FendarenServiceRef.FendarenServices.RadarCashService.GetMaxPrintPage()
                 iMaxPrintPages = iMaxPrintPage
                 iPageFlag = 0
-                ' The bound is inclusive: with iMaxPrintPages = 3 the loop loads and previews page
-                ' flags 0, 1, 2 and 3, which is four previews.
+                ' The bound is inclusive: with iMaxPrintPages = 3 the loop loads page flags 0, 1,
+                ' 2 and 3, and previews each one that has cash-flow rows.
                 Do While iPageFlag <= iMaxPrintPages
                     ' The page flag reaches the loader only through this text box, because
                     ' btnLoadNOCF_Click reads txtPrintPageFlag.Text, so it must be set before the
                     ' load call.
                     txtPrintPageFlag.Text = iPageFlag
                     btnLoadNOCF_Click(sender, e)
+                    If GcCashFlow.DataSource Is Nothing Then iPageFlag += 1 : Continue Do
 
-                    ' Each pass builds a new PrintingSystem, so each page flag gets its own
-                    ' document and preview.
+                    ' Each pass builds a new PrintingSystem, so each page flag with rows gets its
+                    ' own document and preview.
                     PrintingSystem1 = New PrintingSystem()
                     Me.PrintableComponentLink1.Component = Me.GcCashFlow
                     PrintableComponentLink1.EnablePageDialog = True
@@ -309,6 +310,7 @@ Partial Public Class UCRCRptPrinting
                 Loop
             Else
                 btnLoadNOCF_Click(sender, e)
+                If GcCashFlow.DataSource Is Nothing Then Exit Sub
 
                 PrintingSystem1 = New PrintingSystem()
                 Me.PrintableComponentLink1.Component = Me.GcCashFlow
