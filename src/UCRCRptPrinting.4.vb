@@ -24,8 +24,8 @@ Partial Public Class UCRCRptPrinting
 
     ''' <summary>
     ''' Loads placement slips for the current selection and adds the computed columns. r_bRwCnt
-    ''' turns False only when validation blocks the load, and in that case the function also returns
-    ''' False.
+    ''' turns False when validation blocks the load, and the function then returns False, or when
+    ''' no rows are found, and the function then returns True.
     ''' </summary>
     Private Function LoadPlacement(ByRef r_bRwCnt As Boolean) As Boolean
 
@@ -98,10 +98,10 @@ Partial Public Class UCRCRptPrinting
 
             If DTPlacement.Rows.Count = 0 Then
                 MessageBox.Show(strMsgNoMMTrn)
-                ' r_bRwCnt is still True at this point, so an empty result returns False. In page
-                ' mode the caller then shows its load error and stops the page loop at the first
-                ' page without rows.
-                LoadPlacement = Not r_bRwCnt
+                ' An empty result is not a failure. r_bRwCnt turns False and True is returned, so
+                ' in page mode the caller skips this page and goes on to the next.
+                r_bRwCnt = False
+                LoadPlacement = True
                 Exit Function
             End If
 
