@@ -229,7 +229,7 @@ Partial Class UCRCSettlementAdjForMaturity
         Me.GvFinancialInstitution.AppearanceCell.Options.UseBackColor = True
         Me.GvFinancialInstitution.Caption = "GvFinancialInstitution"
         Me.GvFinancialInstitution.FieldName = "qCPCode"
-        Me.GvFinancialInstitution.FieldNameSortGroup = "qFundCode"
+        Me.GvFinancialInstitution.FieldNameSortGroup = "qCPCode"
         Me.GvFinancialInstitution.MinWidth = 140
         Me.GvFinancialInstitution.Name = "GvFinancialInstitution"
         Me.GvFinancialInstitution.OptionsColumn.AllowEdit = False

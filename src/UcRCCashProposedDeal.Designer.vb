@@ -259,7 +259,7 @@ Partial Class UcRCCashProposedDeal
         Me.GvFinancialInstitution.AppearanceHeader.Options.UseFont = True
         Me.GvFinancialInstitution.Caption = "GvFinancialInstitution"
         Me.GvFinancialInstitution.FieldName = "FinancialInstitution"
-        Me.GvFinancialInstitution.FieldNameSortGroup = "qFundCode"
+        Me.GvFinancialInstitution.FieldNameSortGroup = "FinancialInstitution"
         Me.GvFinancialInstitution.MinWidth = 120
         Me.GvFinancialInstitution.Name = "GvFinancialInstitution"
         Me.GvFinancialInstitution.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
