@@ -172,7 +172,7 @@ Public Class UCRCSettlementAdjForMaturity
         GridControl1.DataSource = Nothing
         Dim strFund As String
         ' An empty selection sends Nothing as the fund.
-        If cmbFundCode.SelectedText.Length > 0 Then strFund = cmbFundCode.SelectedText Else strFund = Nothing
+        If cmbFundCode.Text.Length > 0 Then strFund = cmbFundCode.Text Else strFund = Nothing
         dt = FendarenServices.CashService.DownloadAllSettledMaturity(MdlGlobalVariable.g_CurrentCompanyID, dtTradeDate.DateTime, strFund, FendarenServiceRef.SecurityManager.CurrentUser.U_ID)
 
         ' These three columns exist only on the client. Selection drives the check boxes, and
@@ -272,8 +272,8 @@ Public Class UCRCSettlementAdjForMaturity
                         ' Passes the adjustment negated as income, plus the same
                         ' face-plus-absolute-adjustment amount sent to the settlement.
                         bResult = FendarenServices.RadarCashService.UpdatePostionTrnTranIncomeByEventID(objGridView.GetRowCellValue(i, "qEventTrxID"), objGridView.GetRowCellValue(i, "TranIncomeAdj") * -1, objGridView.GetRowCellValue(i, "UnitFaceValue") + Math.Abs(objGridView.GetRowCellValue(i, "TranIncomeAdj")), FendarenServiceRef.SecurityManager.CurrentUser.U_ID)
-                        ' bResult ends up holding the last confirmed row's result, and the summary
-                        ' message below depends on it.
+                        ' bResult ends up holding the last confirmed row's result; the summary
+                        ' message below depends on intCount.
                         If bResult = True Then intCount += 1 : bResult = True Else bResult = False
                         ' Clearing the selection keeps a second save from prompting for rows
                         ' already processed.
@@ -285,7 +285,7 @@ Public Class UCRCSettlementAdjForMaturity
             If bSelect = False Then
                 MsgBox(strMsgSelectOneRow, vbExclamation, strMsgHdrSelectOneRow)
             End If
-            If bResult = True Then
+            If intCount > 0 Then
                 MsgBox(strMsgTotal & intCount & strMsgInterestAdjustSuccessful)
             End If
             objGridView = Nothing
