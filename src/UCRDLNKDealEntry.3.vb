@@ -190,7 +190,7 @@ Partial Public Class UCRDLNKDealEntry
                                     ' principal.
                                     If (Trim(dtFoLNKTrn(iANdx).Uploaded) = "O") Then
                                         dtFoLNKTrn(iANdx).PrincipalAmt = dtFoLNKTrn(iANdx).OrderPrincipalAmt
-                                        dtFoLNKTrn(iANdx).OrderYield = dtFoLNKTrn(iANdx).OrderYield
+                                        dtFoLNKTrn(iANdx).Yield = dtFoLNKTrn(iANdx).OrderYield
 
                                     End If
 
@@ -305,7 +305,7 @@ Partial Public Class UCRDLNKDealEntry
 
                                     If (Trim(dtFoLNKTrn(iANdx).Uploaded) = "O") Then
                                         dtFoLNKTrn(iANdx).PrincipalAmt = dtFoLNKTrn(iANdx).OrderPrincipalAmt
-                                        dtFoLNKTrn(iANdx).OrderYield = dtFoLNKTrn(iANdx).OrderYield
+                                        dtFoLNKTrn(iANdx).Yield = dtFoLNKTrn(iANdx).OrderYield
                                     End If
                                     SetClientInfo(dtFoLNKTrn(iANdx).qFundCode, sStatus, sType)
                                     CType(dtFoLNKTrn(iANdx), DataRow)("ClientType") = sType
