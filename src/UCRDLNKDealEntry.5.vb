@@ -218,7 +218,7 @@ Partial Public Class UCRDLNKDealEntry
             End If
 
 
-            If bSameProd Then
+            If bSameProd AndAlso oInst.Rows.Count > 0 Then
 
                 For i = 0 To oInst.Rows.Count - 1
 
