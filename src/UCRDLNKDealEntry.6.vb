@@ -260,6 +260,11 @@ Partial Public Class UCRDLNKDealEntry
                     ' Start settlement is set two working days after the trade date. Editing the
                     ' start date does not move the trade date back.
                     dtpStartSettleDate.DateTime = FendarenServiceRef.FendarenServices.UtilityService.GetWorkDay(dtpTradeDate.EditValue, 2, sGlobalCountryCode)
+                    If Not dtpMaturityDate.EditValue = Nothing AndAlso dtpMaturityDate.EditValue < dtpStartSettleDate.EditValue Then
+                        MessageBox.Show(MYLanguage.Str_InvalidMaturityDate, MYLanguage.Str_InvalidDate, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        dtpMaturityDate.EditValue = dtpStartSettleDate.EditValue
+                        Exit Sub
+                    End If
             End Select
 
             ' Tenor is recomputed after every validated date change.
