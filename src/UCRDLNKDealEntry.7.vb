@@ -49,8 +49,8 @@ Partial Public Class UCRDLNKDealEntry
 
                         If sIsSuccess Then
                             ' Only rows with a representative get an e-mail. For the others the
-                            ' e-mail status column receives whatever lEmailStatus last held, which
-                            ' starts as "".
+                            ' e-mail status column receives "".
+                            lEmailStatus = ""
                             If .GetRowCellValue(i, gccRepresentative) <> "" Then
                                 SendEmail("C", .GetRowCellValue(i, gccLnkTrnID), lRepMsg, lEmailStatus)
                             End If
