@@ -45,9 +45,10 @@ Partial Public Class UCRDLNKDealEntry
     End Sub
     Private Sub btnListHolding_Click(sender As Object, e As EventArgs) Handles btnListHolding.Click
         Try
-            Dim frmHolding As New FormLNKMaturity
-            frmHolding.setProductType(sDerType, bFO)
-            frmHolding.ShowDialog()
+            Using frmHolding As New FormLNKMaturity
+                frmHolding.setProductType(sDerType, bFO)
+                frmHolding.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -65,16 +66,17 @@ Partial Public Class UCRDLNKDealEntry
     End Sub
 
     Private Sub btnInstruction_Click(sender As Object, e As EventArgs) Handles btnInstruction.Click
-        Dim frm As New FormInstructionList
-        ' The instruction lookup always asks for DCI, whichever linked type is selected.
-        frm.setProductType("DCI")
-        frm.ShowDialog()
-        ' The screen is reinitialised only when something was picked, so cancelling keeps the
-        ' current entries.
-        If frm.GetMultipleResult() <> "" Then
-            Initialize()
-            LoadInstruction(frm.GetMultipleResult())
-        End If
+        Using frm As New FormInstructionList
+            ' The instruction lookup always asks for DCI, whichever linked type is selected.
+            frm.setProductType("DCI")
+            frm.ShowDialog()
+            ' The screen is reinitialised only when something was picked, so cancelling keeps the
+            ' current entries.
+            If frm.GetMultipleResult() <> "" Then
+                Initialize()
+                LoadInstruction(frm.GetMultipleResult())
+            End If
+        End Using
     End Sub
 
     Private Sub dtpMaturityDate_EditValueChanged(sender As Object, e As EventArgs) Handles dtpMaturityDate.EditValueChanged
