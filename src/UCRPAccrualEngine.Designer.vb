@@ -186,7 +186,7 @@ Partial Class UCRPAccrualEngine
         Me.gccAmount.FieldName = "Amount"
         Me.gccAmount.MinWidth = 30
         Me.gccAmount.Name = "gccAmount"
-        Me.gccAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Amount", "{0;n2}")})
+        Me.gccAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Amount", "{0:n2}")})
         Me.gccAmount.Visible = True
         Me.gccAmount.VisibleIndex = 4
         Me.gccAmount.Width = 112
@@ -199,7 +199,7 @@ Partial Class UCRPAccrualEngine
         Me.gccTaxAmount.FieldName = "TaxAmount"
         Me.gccTaxAmount.MinWidth = 30
         Me.gccTaxAmount.Name = "gccTaxAmount"
-        Me.gccTaxAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "TaxAmount", "{0;n2}")})
+        Me.gccTaxAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "TaxAmount", "{0:n2}")})
         Me.gccTaxAmount.Visible = True
         Me.gccTaxAmount.VisibleIndex = 5
         Me.gccTaxAmount.Width = 96

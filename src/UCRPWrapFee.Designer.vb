@@ -126,7 +126,7 @@ Partial Class UCRPWrapFee
         Me.gccAmount.FieldName = "Amount"
         Me.gccAmount.MinWidth = 23
         Me.gccAmount.Name = "gccAmount"
-        Me.gccAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Amount", "{0;n2}")})
+        Me.gccAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Amount", "{0:n2}")})
         Me.gccAmount.Visible = True
         Me.gccAmount.VisibleIndex = 4
         Me.gccAmount.Width = 87
