@@ -327,6 +327,7 @@ Public Class UCRPAccrualEngine
                         Call FendarenServices.ProcessingService.GenFundAcrrualFee(cmbFundGrp.EditValue, dtpStartdate.EditValue, dtpEndDate.EditValue, chkPostJou.Checked, intTransCount)
                         ' A count of zero after the call is reported as "no record".
                         If intTransCount = 0 Then
+                            ShowWaitForm(False)
                             Dim sMsg As String = "Generate Fund's Fees: No record found!"
                             XtraMessageBox.Show(sMsg, "No Record", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         ElseIf chkPostJou.Checked = True Then
@@ -354,6 +355,8 @@ Public Class UCRPAccrualEngine
                         If FendarenServices.ProcessingService.GenPMEOMFeeAccrual(cmbFundGrp.EditValue, dtpEndDate.EditValue, IIf(chkPostJou.Checked, 1, 0), IIf(chkWDL.Checked = False, "N", IIf(cmbWDLType.SelectedIndex = 0, "P", "F")), dtpEndDate.EditValue, IIf(chkWDL.Checked = True And cmbWDLType.SelectedIndex = 0, txtPWDLAmt.Text, 0), cmbFundCoID.EditValue) Then
                             ShowWaitForm(False)
                             XtraMessageBox.Show("Process Done!", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Else
+                            ShowWaitForm(False)
                         End If
                         ' The grid reloads whenever the user confirmed, whatever the service
                         ' returned.
@@ -367,6 +370,8 @@ Public Class UCRPAccrualEngine
                     If FendarenServices.ProcessingService.GenAdHocMJ(cmbFundGrp.EditValue, dtpAdHocDate.EditValue, IIf(chkPostJou.Checked, 1, 0), txtAdHocAmt.EditValue, cmbAdHocCurrency.EditValue, cmbFeeType.EditValue) = True Then
                         ShowWaitForm(False)
                         XtraMessageBox.Show("Process Done!", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Else
+                        ShowWaitForm(False)
                     End If
                 End If
             End If
@@ -402,8 +407,8 @@ Public Class UCRPAccrualEngine
             fd.ShowDialog()
             ' A cancelled dialog leaves FileName empty, so nothing is written.
             If fd.FileName <> "" Then
-                ' Only gvAccEngine is exported, whichever view is currently the main view.
-                gvAccEngine.ExportToXls(fd.FileName)
+                ' The grid's current main view is exported.
+                gcAccEngine.ExportToXls(fd.FileName)
             End If
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
@@ -593,7 +598,8 @@ Public Class UCRPAccrualEngine
             If cmbAction.SelectedIndex = 0 Then
                 Initialise()
                 cmbType.Enabled = True
-                grpPaymentDetails.Enabled = True
+                grpPaymentDetails.Enabled = False
+                dtpStartdate.Enabled = (cmbType.SelectedIndex <> 0)
                 btnGenerate.Enabled = True
                 chkWDL.Enabled = True
                 ' Sets the footer caption on the date column, which carries the date column's
