@@ -29,6 +29,7 @@ Public Class UCRPAgentList
                 Throw
             End If
         Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 #End Region
