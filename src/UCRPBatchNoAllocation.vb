@@ -86,8 +86,8 @@ Public Class UCRPBatchNoAllocation
             Dim sTrnCode As String = IIf(Me.ComboBoxEditTranCode.Text = "ALL", "%%", Me.ComboBoxEditTranCode.Text)
             Dim dtStartDate As Date = Me.dtpAccDate.DateTime
             Dim dtEndDate As Date = Me.DtpEndDate.DateTime
-            Dim sPFCode As String = IIf(Me.cmbAccountCode.SelectedText = "", "%%", Me.cmbAccountCode.SelectedText)
-            Dim sStockCode As String = IIf(Me.cmbFundCode.SelectedText = "", "%%", Me.cmbFundCode.SelectedText)
+            Dim sPFCode As String = IIf(Convert.ToString(Me.cmbAccountCode.EditValue) = "", "%%", Convert.ToString(Me.cmbAccountCode.EditValue))
+            Dim sStockCode As String = IIf(Convert.ToString(Me.cmbFundCode.EditValue) = "", "%%", Convert.ToString(Me.cmbFundCode.EditValue))
 
             ' The grid is cleared before the fetch, so an empty or failed fetch leaves no data
             ' source and Save stops at its first check.
