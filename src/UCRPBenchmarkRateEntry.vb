@@ -84,9 +84,9 @@ Public Class UCRPBenchmarkRateEntry
     End Sub
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
-        ' This runs for Delete wherever focus sits inside this control, not only in the grid. The
+        ' This deletes rows only when the grid has focus and no cell is being edited. The
         ' key is still passed on to the base handler afterwards.
-        If keyData = Keys.Delete Then
+        If keyData = Keys.Delete AndAlso grdRate.ContainsFocus AndAlso Not grdVRate.IsEditing Then
             grdVRate.DeleteSelectedRows()
         End If
         Return MyBase.ProcessCmdKey(msg, keyData)

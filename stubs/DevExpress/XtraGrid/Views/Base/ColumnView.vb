@@ -795,6 +795,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
         End Sub
 
+        Public ReadOnly Property IsEditing As Boolean
+            Get
+                Return GridControl IsNot Nothing AndAlso GridControl.Grid.IsCurrentCellInEditMode
+            End Get
+        End Property
+
         Public ReadOnly Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
             Get
                 If GridControl Is Nothing Then Return Nothing
