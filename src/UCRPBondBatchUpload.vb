@@ -20,7 +20,7 @@ Public Class UCRPBondBatchUpload
             ' A cancelled dialog leaves FileName empty, so nothing is loaded.
             If dialog.FileName <> "" And dialog.FileName <> Nothing Then
                 Dim s_filePath As String = dialog.FileName
-                Dim workBook = New Workbook()
+                Using workBook As New Workbook()
 
                 workBook.LoadDocument(dialog.FileName, DocumentFormat.Xlsx)
                 ' The culture is set so that cell values turned into text use the current culture,
@@ -36,9 +36,11 @@ Public Class UCRPBondBatchUpload
                     gvBatchBondUpload.OptionsView.ColumnAutoWidth = False
                     MessageBox.Show(MYLanguage.Str_ImportDone, MYLanguage.Hdr_Done)
                 End If
+                End Using
             End If
         Catch ex As Exception
-            Throw ex
+            ShowWaitForm(False)
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
 
@@ -151,7 +153,7 @@ Public Class UCRPBondBatchUpload
             ' accepted.
             If CDate(s_tempstr) < CDate(SourceWB.Range("G" & CStr(RecCount)).Value.ToString()) Then
                 ShowWaitForm(False)
-                MessageBox.Show("Invalid Maturity Date at Row " & RecCount.ToString & ": " & s_tempstr.Substring(0, 11) & vbCrLf + vbCrLf & "Maturity Date should be larger than Trade Date", "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Invalid Maturity Date at Row " & RecCount.ToString & ": " & Strings.Left(s_tempstr, 11) & vbCrLf + vbCrLf & "Maturity Date should be larger than Trade Date", "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 b_import = False
                 Exit Sub
             Else
@@ -306,7 +308,7 @@ Public Class UCRPBondBatchUpload
                     dRow.Item("UnitFaceValue") = 0
                     dRow.Item("GrossProceed") = System.Math.Round(System.Math.Abs(CDbl(s_grossProceed)), 2, MidpointRounding.AwayFromZero)
                     dRow.Item("NetProceed") = System.Math.Round(System.Math.Abs(CDbl(s_netProceed)), 2, MidpointRounding.AwayFromZero)
-                    dRow.Item("AccInt") = System.Math.Round(System.Math.Abs(CDbl(s_netProceed)), 2, MidpointRounding.AwayFromZero)
+                    dRow.Item("AccInt") = System.Math.Round(System.Math.Abs(CDbl(s_accInt)), 2, MidpointRounding.AwayFromZero)
             End Select
 
             DT.Rows.Add(dRow)
