@@ -76,6 +76,7 @@ Public Class UCRPBudgetWiz
                         sc.Complete()
                     Catch ex As Exception
                         sc.Dispose()
+                        Throw
                     End Try
                 End Using
                 FillGrid()
