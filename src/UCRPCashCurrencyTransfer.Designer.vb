@@ -544,7 +544,7 @@ Partial Class UCRPCashCurrencyTransfer
         Me.rgTransfer.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgTransfer.Properties.Appearance.Options.UseBackColor = True
         Me.rgTransfer.Properties.Columns = 2
-        Me.rgTransfer.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Injection"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Withdrawal")})
+        Me.rgTransfer.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Injection"), New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Withdrawal")})
         Me.rgTransfer.Size = New System.Drawing.Size(453, 33)
         ToolTipTitleItem9.Text = "Cash Transaction Type"
         ToolTipItem9.LeftIndent = 6
@@ -899,7 +899,7 @@ Partial Class UCRPCashCurrencyTransfer
         Me.rgTransferFor.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgTransferFor.Properties.Appearance.Options.UseBackColor = True
         Me.rgTransferFor.Properties.Columns = 2
-        Me.rgTransferFor.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Injection"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Withdrawal")})
+        Me.rgTransferFor.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Injection"), New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Withdrawal")})
         Me.rgTransferFor.Size = New System.Drawing.Size(453, 33)
         ToolTipTitleItem18.Text = "Cash Transaction Type"
         ToolTipItem18.LeftIndent = 6
