@@ -150,8 +150,8 @@ Public Class UCRPCashCurrencyTransfer
                     QuickCMBLoad("FUNDSDF", v_ObjCmb, v_sKey)
                 Case "CMBCURRENCYCODE", "CMBCURRENCYCODEFOR"
                     QuickCMBLoad("CURSTOCKSDF", v_ObjCmb, v_sKey, , "qStockCode|StockName", "Stock ID |Stock Name")
-                Case "STOCKCYCLE"
-                    QuickCMBLoad("CMBCYCLE", v_ObjCmb, v_sKey)
+                Case "CMBCYCLE"
+                    QuickCMBLoad("STOCKCYCLE", v_ObjCmb, v_sKey, , , , , , 1)
             End Select
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -311,7 +311,7 @@ Public Class UCRPCashCurrencyTransfer
                 End If
             End If
             Dim dt As dsSDFAccounting.paaAAABankAccSdfLookupByPaymentEntityDataTable
-            dt = FendarenServices.SDFAccoutingService.GetBankAccLookupByPaymentEntity("%%", v_sPaymentEntity, v_sPaymentEntityFor, v_sTop)
+            dt = FendarenServices.SDFAccoutingService.GetBankAccLookupByPaymentEntity(v_sBankCode, v_sPaymentEntity, v_sPaymentEntityFor, v_sTop)
             ' An empty lookup leaves the previous list and columns untouched and opens no popup.
             If dt.Rows.Count > 0 Then
                 v_ObjCtrl.Properties.Columns.Clear()
@@ -428,7 +428,7 @@ Public Class UCRPCashCurrencyTransfer
     Private Sub cmbFIFor_ProcessNewValue(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFIFor.ProcessNewValue
         Try
             If Not cmbFundCode.EditValue = "" Then
-                If Not cmbFIFor.EditValue = "" Then
+                If cmbFIFor.Text <> "" Then
                     If FendarenServices.UtilityService.GetCompanySetting("PaymentEntity").ToUpper = "FUND" Then
                         LoadcmbFI2Col(cmbFIFor, cmbFIFor.Text.ToString, Trim(cmbFundCode.Text), "Top")
                     Else
@@ -543,6 +543,8 @@ Public Class UCRPCashCurrencyTransfer
             'setting the default fund contue to loaf  bankbranch
             Me.cmbFI.Text = ""
             Me.txtBankAccNo.Text = ""
+            Me.cmbFIFor.Text = ""
+            Me.txtBankAccNoFor.Text = ""
             Me.CalcAmount.Value = 0
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
