@@ -163,7 +163,7 @@ Partial Public Class UcRPCorpEvtSplit
 
 
                 If e.Column.FieldName = "SCNetProceed" Or e.Column.FieldName = "SCGrossProceed" Or e.Column.FieldName = "UFV" Or e.Column.FieldName = "CostSC" Then
-                    Dim Row As Integer = e.RowHandle
+                    Dim Row As Integer = GView.GetDataSourceRowIndex(e.RowHandle)
                     ' Scale factor from the original event to this split row, e.g. an original
                     ' SCNetProceed of 1000 edited to 250 gives 0.25, so an original SCTaxDiv of 80
                     ' becomes 20.00.
@@ -187,23 +187,23 @@ Partial Public Class UcRPCorpEvtSplit
                     ' The edited column keeps the user's value. Gross is TEDiv plus TaxDiv, plus
                     ' CostSC unless the code is SI. UFV and CostSC are rescaled from the original.
                     If e.Column.FieldName = "SCNetProceed" Then
-                        DTS(Row).SCGrossProceed = CDec(DTS(Row).SCTEDiv + DTS(Row).SCTaxDiv + IIf(cmbTrnCode.EditValue = "SI", 0, DTS(Row).CostSC))
                         DTS(Row).UFV = CType(Math.Round(CType(DTSO(0).UFV, Double) * Multiply, 2, MidpointRounding.AwayFromZero), Decimal)
                         DTS(Row).CostSC = CType(Math.Round(CType(DTSO(0).CostSC, Double) * Multiply, 2, MidpointRounding.AwayFromZero), Decimal)
+                        DTS(Row).SCGrossProceed = CDec(DTS(Row).SCTEDiv + DTS(Row).SCTaxDiv + IIf(cmbTrnCode.EditValue = "SI", 0, DTS(Row).CostSC))
                     End If
 
                     If e.Column.FieldName = "SCGrossProceed" Then
                         ' Net adds other charges and tax amount to the gross components, again
                         ' leaving out CostSC under SI.
-                        DTS(Row).SCNetProceed = CDec(DTS(Row).SCTEDiv + DTS(Row).SCTaxDiv + DTS(Row).SCOthCharges + DTS(Row).SCTaxAmt + IIf(cmbTrnCode.EditValue = "SI", 0, DTS(Row).CostSC))
                         DTS(Row).UFV = CType(Math.Round(CType(DTSO(0).UFV, Double) * Multiply, 2, MidpointRounding.AwayFromZero), Decimal)
                         DTS(Row).CostSC = CType(Math.Round(CType(DTSO(0).CostSC, Double) * Multiply, 2, MidpointRounding.AwayFromZero), Decimal)
+                        DTS(Row).SCNetProceed = CDec(DTS(Row).SCTEDiv + DTS(Row).SCTaxDiv + DTS(Row).SCOthCharges + DTS(Row).SCTaxAmt + IIf(cmbTrnCode.EditValue = "SI", 0, DTS(Row).CostSC))
                     End If
 
                     If e.Column.FieldName = "UFV" Then
+                        DTS(Row).CostSC = CType(Math.Round(CType(DTSO(0).CostSC, Double) * Multiply, 2, MidpointRounding.AwayFromZero), Decimal)
                         DTS(Row).SCGrossProceed = CDec(DTS(Row).SCTEDiv + DTS(Row).SCTaxDiv + IIf(cmbTrnCode.EditValue = "SI", 0, DTS(Row).CostSC))
                         DTS(Row).SCNetProceed = CDec(DTS(Row).SCTEDiv + DTS(Row).SCTaxDiv + DTS(Row).SCOthCharges + DTS(Row).SCTaxAmt + IIf(cmbTrnCode.EditValue = "SI", 0, DTS(Row).CostSC))
-                        DTS(Row).CostSC = CType(Math.Round(CType(DTSO(0).CostSC, Double) * Multiply, 2, MidpointRounding.AwayFromZero), Decimal)
                     End If
 
                     If e.Column.FieldName = "CostSC" Then
