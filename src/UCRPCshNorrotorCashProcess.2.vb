@@ -199,11 +199,13 @@ Partial Public Class UCRPCshNorrotorCashProcess
         ' The history window is modal, so this control waits until it is closed.
         Dim f As New FormCashErrorMsgHistoryView
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub btnMapping_Click(sender As Object, e As EventArgs) Handles btnMapping.Click
         Dim f As New FormCashNorrotorMappingCode
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     ''' <summary>
@@ -230,6 +232,8 @@ Partial Public Class UCRPCshNorrotorCashProcess
                 ' open, so they are skipped.
                 If sFile.Contains("~$") Then Continue For
                 Dim appXL As Microsoft.Office.Interop.Excel.Application = Nothing
+                Dim wb As Microsoft.Office.Interop.Excel.Workbook = Nothing
+                Dim ws As Microsoft.Office.Interop.Excel.Worksheet = Nothing
                 Try
                     Dim sFilename As String = sFile.Substring(sFile.LastIndexOf("\") + 1)
                     ' The business date becomes a dash plus eight digits (year, month, day) in
@@ -243,10 +247,10 @@ Partial Public Class UCRPCshNorrotorCashProcess
                             Dim ii As Integer = 0
                             appXL = New Microsoft.Office.Interop.Excel.Application
 
-                            Dim wb As Microsoft.Office.Interop.Excel.Workbook = appXL.Workbooks.Open(sFile)
+                            wb = appXL.Workbooks.Open(sFile)
                             ' Each workbook must have a sheet named "null". Otherwise the lookup
                             ' throws, and the Catch ends the import.
-                            Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Sheets("null")
+                            ws = wb.Sheets("null")
                             Call SetWaitFormText("Processing...", "Reading " & sFilename)
                             lbMsg.Items.Add("Processing " & sFilename & " in " & sPath)
                             Call CheckAndImportMaturityExceltoSystem(ws, sFilename, k, ii)
@@ -293,12 +297,14 @@ Partial Public Class UCRPCshNorrotorCashProcess
 
                 Catch ex As Exception
                     ' Any failure on one file logs the exception and abandons every remaining
-                    ' file. Only the Excel application is released here, not the sheet or workbook
-                    ' objects.
+                    ' file. The Excel application and any sheet or workbook objects are released
+                    ' here.
                     Call ShowWaitForm(False)
                     If appXL IsNot Nothing Then
                         appXL.Workbooks.Close()
                         appXL.Quit()
+                        If ws IsNot Nothing Then releaseObject(ws)
+                        If wb IsNot Nothing Then releaseObject(wb)
                         releaseObject(appXL)
                     End If
                     lbMsg.Items.Add(sFile & vbCrLf & ex.ToString)
@@ -334,6 +340,8 @@ Partial Public Class UCRPCshNorrotorCashProcess
             For Each sFile As String In My.Computer.FileSystem.GetFiles(FolderPath)
                 If sFile.Contains("~$") Then Continue For
                 Dim appXL As Microsoft.Office.Interop.Excel.Application = Nothing
+                Dim wb As Microsoft.Office.Interop.Excel.Workbook = Nothing
+                Dim ws As Microsoft.Office.Interop.Excel.Worksheet = Nothing
                 Try
 
                     Dim sFilename As String = sFile.Substring(sFile.LastIndexOf("\") + 1)
@@ -341,8 +349,8 @@ Partial Public Class UCRPCshNorrotorCashProcess
 
                         appXL = New Microsoft.Office.Interop.Excel.Application
 
-                        Dim wb As Microsoft.Office.Interop.Excel.Workbook = appXL.Workbooks.Open(sFile)
-                        Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Sheets("null")
+                        wb = appXL.Workbooks.Open(sFile)
+                        ws = wb.Sheets("null")
                         Call SetWaitFormText("Processing...", "Reading " & sFilename)
                         lbMsg.Items.Add("Processing " & sFilename & " in " & FolderPath)
                         Call CheckAndImportForeignPlacementExceltoSystem(ws, sFilename, ii, iForeignPL, iNoFilter)
@@ -360,6 +368,8 @@ Partial Public Class UCRPCshNorrotorCashProcess
                     If appXL IsNot Nothing Then
                         appXL.Workbooks.Close()
                         appXL.Quit()
+                        If ws IsNot Nothing Then releaseObject(ws)
+                        If wb IsNot Nothing Then releaseObject(wb)
                         releaseObject(appXL)
                     End If
                     lbMsg.Items.Add(sFile & vbCrLf & ex.ToString)
