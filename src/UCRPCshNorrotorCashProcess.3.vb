@@ -33,6 +33,8 @@ Partial Public Class UCRPCshNorrotorCashProcess
                 If FileName.Contains("~$") Then
                 Else
                     Dim oXls As New Microsoft.Office.Interop.Excel.Application
+                    Dim myWB As Microsoft.Office.Interop.Excel.Workbook = Nothing
+                    Dim mySheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
                     Try
                         Dim strFileName As String = FileName.Substring(FileName.LastIndexOf("\") + 1)
                         ' Loan-query dispatch workbooks are not placement tickets. This Excel
@@ -43,8 +45,6 @@ Partial Public Class UCRPCshNorrotorCashProcess
                             releaseObject(oXls)
                             Continue For
                         End If
-                        Dim myWB As Microsoft.Office.Interop.Excel.Workbook
-                        Dim mySheet As Microsoft.Office.Interop.Excel.Worksheet
 
                         myWB = oXls.Workbooks.Open(FileName)
                         ' Each workbook must contain a "DealTick" sheet. If it is missing, the
@@ -67,6 +67,8 @@ Partial Public Class UCRPCshNorrotorCashProcess
                         ShowWaitForm(False)
                         oXls.Workbooks.Close()
                         oXls.Quit()
+                        If mySheet IsNot Nothing Then releaseObject(mySheet)
+                        If myWB IsNot Nothing Then releaseObject(myWB)
                         releaseObject(oXls)
                         lbMsg.Items.Add(FileName + vbNewLine + ex.ToString)
                         ' The failure, with the full exception text, is logged to the back-office
