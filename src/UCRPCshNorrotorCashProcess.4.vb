@@ -30,7 +30,7 @@ Partial Public Class UCRPCshNorrotorCashProcess
         ' row 9.
         Dim Nstartrow As Integer = 9
         For xsr As Integer = 1 To 1000
-            If ObjSheet.Range("A" & xsr).Value IsNot Nothing AndAlso ObjSheet.Range("A" & xsr).Value = "Fund Code" Then
+            If ObjSheet.Range("A" & xsr).Value IsNot Nothing AndAlso ObjSheet.Range("A" & xsr).Value.ToString() = "Fund Code" Then
                 Nstartrow = xsr + 1
                 Exit For
             End If
@@ -82,7 +82,7 @@ Partial Public Class UCRPCshNorrotorCashProcess
                                 ' the row as booked, and it is skipped. Doubling the quotes keeps
                                 ' the remark a valid SQL literal. An empty remark never takes this
                                 ' check.
-                                If Not FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qMasterID", "BoAAAPositionTrn", "1", "1", " and Remarks like '" & dRw("Remarks").ToString().Replace("'", "''") & "' AND qTrnCode in ('RP','FP')") = "0" Then
+                                If Not FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qMasterID", "BoAAAPositionTrn", "1", "1", " and Remarks like '" & dRw("Remarks").ToString().Replace("!", "!!").Replace("%", "!%").Replace("_", "!_").Replace("'", "''") & "' ESCAPE '!' AND qTrnCode in ('RP','FP')") = "0" Then
                                     Continue For
                                 End If
                             End If
