@@ -16,7 +16,7 @@ Partial Public Class UCRPCshNorrotorCashProcess
         Dim iDataPos As Integer = 1
         For iDataPos = 1 To 100
             If ObjSheet("A" & iDataPos).Value IsNot Nothing Then
-                If ObjSheet("A" & iDataPos).Value = "Fund Code" Then
+                If ObjSheet("A" & iDataPos).Value.ToString() = "Fund Code" Then
                     TempPos = iDataPos + 1
                     Exit For
                 End If
@@ -46,9 +46,9 @@ Partial Public Class UCRPCshNorrotorCashProcess
                     CurYYYYMMDD = FendarenServices.UtilityService.GetBoBizDate(0, 0)
                     If ObjSheet("J" & i).Value IsNot Nothing Then
                         Dim PosDate As String = FendarenServices.UtilityService.GetBoBizDate(0, 0).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
-                        ' Rows whose maturity text does not contain the business date as yyyyMMdd
-                        ' are skipped silently, with no warning or exception.
-                        If Not ObjSheet("J" & i).Value.ToString().Contains(PosDate) Then
+                        ' Rows whose maturity is text that does not contain the business date as
+                        ' yyyyMMdd are skipped silently, with no warning or exception.
+                        If Not (TypeOf ObjSheet("J" & i).Value Is Date OrElse ObjSheet("J" & i).Value.ToString().Contains(PosDate)) Then
                             Continue For
                         End If
                         If Not (IsDate(ObjSheet("J" & i).Value)) Then
