@@ -210,13 +210,20 @@ Partial Public Class UCRPCshNorrotorCashProcess
 
                         '---------END excel----------
 
+                    Else
+                        xlXenosApp.Quit()
+                        releaseObject(xlXenosApp)
                     End If
                 End Using
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+                xlXenosApp.DisplayAlerts = False
+                xlXenosApp.Quit()
                 releaseObject(xlXenosApp)
             End Try
         Else
+            xlXenosApp.Quit()
+            releaseObject(xlXenosApp)
             MessageBox.Show("No front office data in Database. Kindly upload data first.", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Stop)
         End If
     End Sub
