@@ -46,6 +46,9 @@ Partial Public Class UcRPDEVEventMngt
     Private Sub ExecuteEvent(ByVal v_bKO As Boolean, ByVal v_bCoupon As Boolean, ByVal v_bFixing As Boolean,
                              ByVal v_sValidStatusDesc As String, ByVal v_sValidStatusFlag As String)
         Try
+            ' With the grid unbound there are no rows on screen to act on.
+            If gcDEVEvtMngt.DataSource Is Nothing Then Exit Sub
+
             If MessageBox.Show("Confirm " &
                                    IIf(v_bKO = True, "Close|Knockout", "Execute") &
                                    " selected trade(s)?",
