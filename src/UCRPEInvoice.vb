@@ -108,7 +108,7 @@ Public Class UCRPEInvoice
             dtGridshow = Nothing
             GCInvoice.DataSource = Nothing
 
-            If IsNothing(sCombineEinvoiceCredit) Then
+            If String.IsNullOrEmpty(sCombineEinvoiceCredit) Then
                 sCombineEinvoiceCredit = 0
             End If
 
@@ -245,7 +245,7 @@ Public Class UCRPEInvoice
             Dim dt As New DataTable
             Dim dt2 As New DataTable
             Dim dtnew As New DataTable
-            If IsNothing(sCombineEinvoiceCredit) = True Then
+            If String.IsNullOrEmpty(sCombineEinvoiceCredit) = True Then
                 sCombineEinvoiceCredit = 0
             End If
             ' The indexes follow the order of the rgAction items: 0 e-invoice, 1 self-billed, 2
@@ -458,10 +458,11 @@ Public Class UCRPEInvoice
 
     Private Sub BtnSetting_Click(sender As Object, e As EventArgs) Handles BtnSetting.Click
         Try
-            Dim frm As New FormEInvoiceSetting
-            ' The dialog is modal. Settings it changes are read again on the next Generate, but
-            ' not the value read at creation.
-            frm.ShowDialog()
+            Using frm As New FormEInvoiceSetting
+                ' The dialog is modal. Settings it changes are read again on the next Generate, but
+                ' not the value read at creation.
+                frm.ShowDialog()
+            End Using
 
         Catch ex As System.Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
