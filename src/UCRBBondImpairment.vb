@@ -157,8 +157,9 @@ Public Class UCRBBondImpairment
     Private Sub gvBndImpairment_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gvBndImpairment.DoubleClick
 
         Try
-            ' The grid has no data source until the first enquiry, since Initialize clears it.
-            If IsNothing(gvBndImpairment.DataSource) Then Exit Sub
+            ' The grid has no data source until the first enquiry, since Initialize clears it, and
+            ' an enquiry that finds nothing leaves no row to open.
+            If IsNothing(gvBndImpairment.DataSource) OrElse IsNothing(gvBndImpairment.GetDataRow(gvBndImpairment.FocusedRowHandle)) Then Exit Sub
 
             Dim CloseFlag As Boolean = False
             Dim ImpairmentForm As FormRBBndImpairment = New FormRBBndImpairment

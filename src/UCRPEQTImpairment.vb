@@ -218,6 +218,9 @@ Public Class UCRPEQTImpairment
             Dim v_datarow As DataRow
             ' The detail form gets the DataRow of the focused row.
             v_datarow = Me.gvEqtImpairment.GetDataRow(Me.gvEqtImpairment.FocusedRowHandle)
+            If v_datarow Is Nothing Then
+                Exit Sub
+            End If
 
             Dim objEqtImpairmentForm As FormEQTImpairment = New FormEQTImpairment(v_datarow)
             objEqtImpairmentForm.Show()
