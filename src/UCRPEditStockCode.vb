@@ -153,8 +153,8 @@ Public Class UCRPEditStockCode
     End Sub
 
     ''' <summary>
-    ''' Looks up the typed code and shows the first matching row. With no match, the fields keep
-    ''' their previous values, but they are still disabled below.
+    ''' Looks up the typed code and shows the first matching row. With no match on a non-empty code,
+    ''' the fields are cleared and Edit is hidden; they are still disabled below.
     ''' </summary>
     Public Sub CmbStockCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbStockCode.EditValueChanged
         Try
@@ -199,6 +199,16 @@ Public Class UCRPEditStockCode
                 ' Edit and Save share the same position, so one is shown in place of the other.
                 BtnEdit.Visible = True
                 BtnSave.Visible = False
+            ElseIf cmbStockCode.Text <> "" Then
+                txtStockName.Text = ""
+                txtDescription.Text = ""
+                txtProductType.Text = ""
+                txtUpdateDate.Text = ""
+                txtUpdateTime.Text = ""
+                txtUpdateBy.Text = ""
+                BtnEdit.Visible = False
+                BtnSave.Visible = True
+                BtnSave.Enabled = False
             End If
             txtDescription.Enabled = False
             txtProductType.Enabled = False
