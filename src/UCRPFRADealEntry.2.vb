@@ -39,9 +39,9 @@ Partial Public Class UCRPFRADealEntry
                     ElseIf name = "dtpStartPeriod" OrElse name = "txtEndMonth" Then
 
                         If txtEndMonth.Text <> "" Then
-                            ' This offset is added to the start period, not the deal date. With an
-                            ' end month of 9, the end date is the start period plus 9 months.
-                            Dim dtDate As Date = DateAdd(DateInterval.Month, CInt(txtEndMonth.Text), dtpStartPeriod.EditValue)
+                            ' This offset is added to the deal date, like the start month. With an
+                            ' end month of 9, the end date is the deal date plus 9 months.
+                            Dim dtDate As Date = DateAdd(DateInterval.Month, CInt(txtEndMonth.Text), dtpDealDate.EditValue)
                             dtpEndPeriod.EditValue = FendarenServiceRef.FendarenServices.UtilityService.GetWorkDay(dtDate, 0, sGlobalCountryCode)
                             ' The payment date always follows the start period here. OPEN mode
                             ' disables dtpPayDate for that reason.
