@@ -129,6 +129,7 @@ Partial Public Class UcRPFXSwap
 
             DTFXS = New DataTable
             DTFXS = frm.ReturnSelectedMethod(sParcelID, dtLastBizDate, sMasterID, iLevel, sStockCode)
+            frm.Dispose()
 
             ' On Nothing the grid stays empty and bCalc stays False.
             If DTFXS Is Nothing Then
@@ -158,6 +159,16 @@ Partial Public Class UcRPFXSwap
                 sCurrency = UtilityService.GetStockCurrency(sStockCode)
 
                 RadarPortFolioService.IRSDTwithLimit(DTSource, sStockCode, sCurrency, "S", 0, dtBizDate, False)
+
+                If DTSource.Rows.Count = 0 Then
+                    Initialise()
+
+                    bNew = True
+
+                    bCalc = True
+
+                    Exit Sub
+                End If
 
                 txtStockCode.Text = sStockCode
 

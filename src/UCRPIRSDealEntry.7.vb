@@ -66,6 +66,10 @@ Partial Public Class UCRPIRSDealEntry
                     sCurrency = FendarenServices.UtilityService.GetStockCurrency(sStockCode)
 
                     FendarenServices.RadarPortFolioService.IRSDTwithLimit(dtHolding, sStockCode, sCurrency, "S", 0, dtBizDate, False)
+                    If dtHolding.Rows.Count = 0 Then
+                        InitVIRS()
+                        Exit Sub
+                    End If
 
                     ' The column is added only if absent, and its default of 0 fills existing
                     ' rows. It must exist before the loops below write to it.
@@ -282,6 +286,10 @@ Partial Public Class UCRPIRSDealEntry
                     sCurrency = FendarenServices.UtilityService.GetStockCurrency(sStockCode)
 
                     FendarenServices.RadarPortFolioService.IRSDTwithLimit(dtHolding, sStockCode, sCurrency, "S", 0, dtBizDate, False)
+                    If dtHolding.Rows.Count = 0 Then
+                        InitCCIRS()
+                        Exit Sub
+                    End If
 
 
                     txtCStockCode.Text = sStockCode
