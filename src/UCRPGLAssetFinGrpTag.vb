@@ -81,12 +81,18 @@ Public Class UCRPGLAssetFinGrpTag
 
             If MessageBox.Show(MYLanguage.Str_DeleteRequest + "?" + vbCrLf + recordNames, MYLanguage.Stt_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 For Each rowHandle In selectedRowHandles
-                    Dim dtGLAssetFinGrp As New dsSDFAccounting.BoAAAGLAssetFinGrpSdfDataTable
+                    For Each column As DevExpress.XtraGrid.Columns.GridColumn In gvGLAssetFinGrp.Columns
+                        If column.FieldName <> "qGLCode" AndAlso column.FieldName <> "Description" Then
+                            Dim dtGLAssetFinGrp As New dsSDFAccounting.BoAAAGLAssetFinGrpSdfDataTable
 
-                    dtGLAssetFinGrp = FendarenServices.SDFAccoutingService.GetGLAssetFinGrpData(gvGLAssetFinGrp.GetRowCellValue(rowHandle, "qGLCode"), gvGLAssetFinGrp.GetRowCellValue(rowHandle, "qAssetAccType"), gvGLAssetFinGrp.GetRowCellValue(rowHandle, "qRptGrp3ID"))
-                    ' Expects the lookup to return at least one row for the selected keys.
-                    dtGLAssetFinGrp.Rows(0).Delete()
-                    FendarenServices.SDFAccoutingService.UpdateGLAssetFinGrpSdf(dtGLAssetFinGrp)
+                            dtGLAssetFinGrp = FendarenServices.SDFAccoutingService.GetGLAssetFinGrpData(gvGLAssetFinGrp.GetRowCellValue(rowHandle, "qGLCode"), column.FieldName.Split("-"c)(0).Trim(), selectedFinGrp3)
+                            ' Only asset columns with a stored link for this GL code return a row.
+                            If dtGLAssetFinGrp.Rows.Count > 0 Then
+                                dtGLAssetFinGrp.Rows(0).Delete()
+                                FendarenServices.SDFAccoutingService.UpdateGLAssetFinGrpSdf(dtGLAssetFinGrp)
+                            End If
+                        End If
+                    Next
                 Next
                 FillGrid()
                 MessageBox.Show(MYLanguage.Str_SuccessfullyDeleted, MYLanguage.Str_Delete, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -268,6 +274,7 @@ Public Class UCRPGLAssetFinGrpTag
                 End If
             Next
 
+            RemoveHandler gvGLAssetFinGrp.CellValueChanged, AddressOf GvGLAssetFinGrp_CellValueChanged
             AddHandler gvGLAssetFinGrp.CellValueChanged, AddressOf GvGLAssetFinGrp_CellValueChanged
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
