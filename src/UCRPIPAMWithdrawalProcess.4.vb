@@ -36,7 +36,11 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
                     ShowWaitForm(False)
 
-                    MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If sResult Then
+                        MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Else
+                        MessageBox.Show("Failed to reject the request.", "Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End If
 
                 End If
 
@@ -92,6 +96,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 End If
             End If
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -165,8 +170,8 @@ Partial Public Class UCRPIPAMWithdrawalProcess
     End Sub
 
     Private Sub btnBatchUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBatchUpload.Click
-        ' Created before the Try so the Catch can close and quit it.
-        Dim xlApp As New Excel.Application()
+        ' Declared before the Try so the Catch can close and quit it.
+        Dim xlApp As Excel.Application = Nothing
         Try
             ShowWaitForm(True)
 
@@ -333,9 +338,11 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             ' an error.
             ExceptionPolicy.HandleException(ex, "PresentationPolicy")
 
-            xlApp.Workbooks.Close()
-            xlApp.Quit()
-            releaseObject(xlApp)
+            If xlApp IsNot Nothing Then
+                xlApp.Workbooks.Close()
+                xlApp.Quit()
+                releaseObject(xlApp)
+            End If
         End Try
 
     End Sub
