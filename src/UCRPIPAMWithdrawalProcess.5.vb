@@ -20,6 +20,9 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             ' When the policy does not ask for a rethrow, the function returns Integer's default,
             ' 0.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        Finally
+            v_ObjApp.Quit()
+            releaseObject(v_ObjApp)
         End Try
     End Function
 #End Region
