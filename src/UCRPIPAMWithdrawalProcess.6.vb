@@ -421,6 +421,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             Dim frmProcess As New FormCYDATRAWithdrawalProcess(cmbEnquiryBatch.Text, 1, "")
             Me.Cursor = Cursors.WaitCursor
             frmProcess.ShowDialog()
+            frmProcess.Dispose()
             Me.Cursor = Cursors.Default
             cmbEnquiryBatch.SetMyValue("")
 
@@ -446,6 +447,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             Dim frmProcess As New FormCYDATRAWithdrawalProcess(cmbEnquiryBatch.Text, 2, "F")
             Me.Cursor = Cursors.WaitCursor
             frmProcess.ShowDialog()
+            frmProcess.Dispose()
             Me.Cursor = Cursors.Default
             cmbEnquiryBatch.SetMyValue("")
 
