@@ -77,10 +77,14 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     ShowWaitForm(True)
                     ' The request is sent with the whole table, not only the rows whose Select is
                     ' checked.
-                    FendarenServices.CapitalService.WithdrawalRequestApproveReject(dtCapital, "P")
+                    Dim sResult As Boolean = FendarenServices.CapitalService.WithdrawalRequestApproveReject(dtCapital, "P")
                     LoadGrid("N/A", "W")
                     ShowWaitForm(False)
-                    MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If sResult Then
+                        MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Else
+                        MessageBox.Show("Failed to approve the request.", "Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End If
                 End If
             Else
                 Dim bid As Integer = 0
@@ -99,6 +103,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 LoadEditBatchGrid(bid.ToString)
             End If
         Catch ex As Exception
+            ShowWaitForm(False)
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then Throw
         End Try
     End Sub
@@ -157,6 +162,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             Dim frm As New FormCYDATRAWithdrawalProcess(cmbPrintBatch.Text, 4, "")
             Me.Cursor = Cursors.WaitCursor
             frm.ShowDialog()
+            frm.Dispose()
             Me.Cursor = Cursors.Default
             ' Clearing the batch fires EditValueChanged with empty text, which does nothing. The
             ' grid stays empty until a batch is chosen again, so edited cheque details are
