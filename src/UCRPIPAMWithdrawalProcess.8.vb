@@ -50,7 +50,6 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
 
         If cmbPrintBatch.Text <> "" Then
-            xlApp = New Excel.Application
             ' Only rows with status "T" for the selected batch are exported. An empty result falls
             ' through to the "No related batch data." message.
             vhistory = FendarenServices.CapitalService.GetCYDATRAWithdrawalByBatchIDNStatus(cmbPrintBatch.Text, "T")
@@ -65,6 +64,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                         SaveFileDialog1.FilterIndex = 3
                         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
                             f = SaveFileDialog1.FileName
+                            xlApp = New Excel.Application
                             dS = New DataSet
                             dt = New DataTable
                             myMissing = Reflection.Missing.Value
@@ -121,7 +121,6 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                                     Else
                                         dr("StockSoldOffDate") = vhistory(i).ProcessDate
                                     End If
-                                    dr("StockSoldOffDate") = vhistory(i).ProcessDate
                                     dr("SettleCurrency") = vhistory(i).SettCurr
                                     dr("RequestAmount") = vhistory(i).GrossProceed
                                     ' Totals accumulate in Double from the Decimal cell values, so
@@ -299,6 +298,10 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Nothing)
 
+                    If xlApp IsNot Nothing Then
+                        xlApp.DisplayAlerts = False
+                        xlApp.Quit()
+                    End If
                     releaseObject(xlApp)
                 End Try
             Else
