@@ -82,9 +82,16 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 If cmbSettCurr.Text = cmbPayCurr.Text Then
                     lcExchgRate.Text = "Rate (" & cmbSettCurr.Text & "/" & cmbPayCurr.Text & ") : 1.0000"
                 Else
-                    LastExchgRate = FendarenServiceRef.FendarenServices.UtilityService.GetExchangeRate(FendarenServiceRef.FendarenServices.UtilityService.GetWeekDay(dtpNotificationDate.DateTime, 0), cmbSettCurr.Text, cmbPayCurr.Text, 1, "F",
-                                                                                             3, "", "", CInt(FendarenServiceRef.FendarenServices.UtilityService.GetDesc("FXSource", "aaAAAFundSdf", "qFundCode", cmbFundCode.Text, "")))
-                    lcExchgRate.Text = "Rate (" & cmbSettCurr.Text & "/" & cmbPayCurr.Text & ") : " & LastExchgRate.ToString
+                    Dim FXSource As String = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("FXSource", "aaAAAFundSdf", "qFundCode", cmbFundCode.Text, "")
+                    If FXSource = "" Then
+                        lcExchgRate.Text = ""
+                        txtAmount.Enabled = False
+                        MessageBox.Show("No FX source is configured for the selected fund.", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Else
+                        LastExchgRate = FendarenServiceRef.FendarenServices.UtilityService.GetExchangeRate(FendarenServiceRef.FendarenServices.UtilityService.GetWeekDay(dtpNotificationDate.DateTime, 0), cmbSettCurr.Text, cmbPayCurr.Text, 1, "F",
+                                                                                             3, "", "", CInt(FXSource))
+                        lcExchgRate.Text = "Rate (" & cmbSettCurr.Text & "/" & cmbPayCurr.Text & ") : " & LastExchgRate.ToString
+                    End If
                 End If
             Else
                 lcNAV.Text = ""
@@ -139,6 +146,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             Dim OBj As New FormCYDATRAWithdrawalProcess(cmbEnquiryBatch.Text, 3, "")
             Me.Cursor = Cursors.WaitCursor
             OBj.ShowDialog()
+            OBj.Dispose()
             Me.Cursor = Cursors.Default
             ' After the dialog closes, the batch and grid are cleared and the grid switches to
             ' showing the process date column instead of the selection column.
