@@ -22,7 +22,7 @@ Partial Public Class UCRPIRSDealEntry
         Dim bRetVal As Boolean
 
         'Equity=0/FX=1
-        If CType(cmbSettCurr, LookUpEdit).Text = sGlobalCurr Then
+        If CType(GetObj(v_sIRSType, "SettCurr"), LookUpEdit).Text = sGlobalCurr Then
             iISEquity = 0
         Else
             iISEquity = 1
