@@ -68,7 +68,7 @@ Partial Public Class UCRPIRSDealEntry
         AddHandler cmbCFloatIndex.ButtonPressed, AddressOf comboControl_ButtonPressed
         AddHandler cmbCSwapFloatIndex.ButtonPressed, AddressOf comboControl_ButtonPressed
         AddHandler cmbCCurrencyPair.ButtonPressed, AddressOf comboControl_ButtonPressed
-        AddHandler cmbSettCurr.ButtonPressed, AddressOf comboControl_ButtonPressed
+        AddHandler cmbCSettCurr.ButtonPressed, AddressOf comboControl_ButtonPressed
 
         ' These arrays must be built after InitializeComponent, because the WithEvents fields are
         ' Nothing until then and each array keeps the references it holds at this moment. objVAll
