@@ -201,7 +201,7 @@ Partial Public Class UCRPIRSDealEntry
             Exit Function
         End If
 
-        If drView("qFundCode") <> "" Then
+        If drView("qFundCode").ToString <> "" Then
             For I As Integer = 0 To DTVIRS.Rows.Count - 1
                 If DTVIRS(I)("qFundCode") = drView("qFundCode") Then
                     iCount += 1
