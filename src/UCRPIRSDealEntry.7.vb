@@ -34,7 +34,7 @@ Partial Public Class UCRPIRSDealEntry
                 Me.Cursor = Cursors.WaitCursor
                 FLH.ShowDialog()
 
-                DTVIRS.Rows.Clear()
+                If DTVIRS IsNot Nothing Then DTVIRS.Rows.Clear()
                 DTVIRS = New DataTable
                 DTVIRS = FLH.ReturnSelectedMethod(sParcelID, dtProcessDate, sPortFolioID, bID, sStockCode)
                 ' Nothing means the dialog returned no selection. The cursor must be reset before
