@@ -238,10 +238,12 @@ Partial Public Class UCRPIRSDealEntry
                     cmbCCurr.SetMyValue(UtilityService.GetDesc("qCurrencyCode", "aaDerSecurityPdf", "qStockCode", dr("qStockCode"), ""))
                     txtCSwapCurr.Text = UtilityService.GetDesc("qFloatCurrency", "aaDerSecurityPdf", "qStockCode", dr("qStockCode"), "")
 
-                    ' This only ever unchecks. Otherwise the box keeps whatever state it had
-                    ' before this load.
+                    ' Unchecked for zero proceeds or a fixing, checked otherwise, so no state
+                    ' carries over from the previous load.
                     If dr("SCNetProceed") = 0 Or sCTrnMode = "F" Then
                         chkExchgPrincipal.Checked = False
+                    Else
+                        chkExchgPrincipal.Checked = True
                     End If
                     Call HandleCtrlEnable("CRS", sCTrnMode)
                     ' DerType sets both legs' fix/float. Only 4 and 6 load the swap-leg float
