@@ -153,7 +153,9 @@ Partial Public Class UCRPIRSDealEntry
 
     Private Sub btnCashFlow_Click(sender As Object, e As EventArgs) Handles btnCashFlow.Click
         Try
-            Dim CShForm As New FormIRSCashFlow : CShForm.ShowDialog()
+            Using CShForm As New FormIRSCashFlow
+                CShForm.ShowDialog()
+            End Using
 
         Catch err As Exception
             If ExceptionPolicy.HandleException(err, "PresentationPolicy") Then
@@ -310,7 +312,7 @@ Partial Public Class UCRPIRSDealEntry
             Dim y = CType(gcIRS.DataSource, DataTable) : i_Cnt = y.Rows.Count - 1
             ' A last row with no fund is removed before printing so that it does not appear on the
             ' report.
-            If y(i_Cnt).Item("qFundCode") = "" Then y(i_Cnt).Delete()
+            If i_Cnt >= 0 AndAlso y(i_Cnt).Item("qFundCode") = "" Then y(i_Cnt).Delete()
 
             ' Grid columns are hidden only for document creation and are shown again afterward.
             SetGridColsVisible(False) : PrintingSystem1.PageSettings.TopMargin = 150 : PrintingSystem1.PageSettings.LeftMargin = 50 : PrintingSystem1.PageSettings.RightMargin = 50
