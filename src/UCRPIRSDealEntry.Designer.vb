@@ -826,7 +826,7 @@ Partial Class UCRPIRSDealEntry
         Me.gccCFundCode.ColumnEdit = Me.gccCmbFundCode
         Me.gccCFundCode.FieldName = "qFundCode"
         Me.gccCFundCode.Name = "gccCFundCode"
-        Me.gccCFundCode.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "qFundCode", "Total")})
+        Me.gccCFundCode.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Custom, "qFundCode", "Total")})
         Me.gccCFundCode.Visible = True
         Me.gccCFundCode.VisibleIndex = 0
         '
