@@ -17,7 +17,7 @@ Partial Public Class UcRPIncomeAdj
     ''' </summary>
     Private Sub txtSCGrossProceed_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSCGrossProceed.Validating
 
-        If CDbl(txtSCGrossProceed.Text) < 0 And (Not IsNumeric(txtSCGrossProceed.Text)) Then
+        If (Not IsNumeric(txtSCGrossProceed.Text)) OrElse CDbl(txtSCGrossProceed.Text) < 0 Then
             MsgBox("Value must greater than 0.")
             txtSCGrossProceed.Text = Math.Round(c_SCGrossProceed, 2)
         Else
@@ -88,7 +88,7 @@ Partial Public Class UcRPIncomeAdj
     ''' differences.
     ''' </summary>
     Private Sub txtSCNetProceed_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSCNetProceed.Validating
-        If CDbl(txtSCNetProceed.Text) < 0 And (Not IsNumeric(txtSCNetProceed.Text)) Then
+        If (Not IsNumeric(txtSCNetProceed.Text)) OrElse CDbl(txtSCNetProceed.Text) < 0 Then
             MsgBox("Value must greater than 0.")
             txtSCNetProceed.Text = Math.Round(c_SCNetProceed, 2)
         Else
@@ -140,7 +140,7 @@ Partial Public Class UcRPIncomeAdj
 
         Dim dTempTaxGross As Double
 
-        If CDbl(txtSCTaxGrossProceed.Text) < 0 And (Not IsNumeric(txtSCTaxGrossProceed.Text)) Then
+        If Not IsNumeric(txtSCTaxGrossProceed.Text) Then
             MsgBox("Value must greater than 0.")
             txtSCTaxGrossProceed.Text = Math.Round(c_SCTaxGrossProceed, 2)
         Else
@@ -171,14 +171,14 @@ Partial Public Class UcRPIncomeAdj
                         End If
                     End If
                 End If
-                d_SCTaxGrossProceed = dTempTaxGross
+                d_SCTaxGrossProceed = CDbl(txtSCTaxGrossProceed.Text)
             End If
         End If
     End Sub
 
     Private Sub txtSCTaxExempGrossProceed_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSCTaxExempGrossProceed.Validating
 
-        If CDbl(txtSCTaxExempGrossProceed.Text) < 0 And (Not IsNumeric(txtSCTaxExempGrossProceed.Text)) Then
+        If Not IsNumeric(txtSCTaxExempGrossProceed.Text) Then
             MsgBox("Value must greater than 0.")
             txtSCTaxExempGrossProceed.Text = Math.Round(c_SCTaxExeGrossProceed, 2)
         Else
@@ -228,7 +228,7 @@ Partial Public Class UcRPIncomeAdj
 
     Private Sub txtSCOtherCharges_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSCOtherCharges.Validating
 
-        If CDbl(txtSCOtherCharges.Text) < 0 And (Not IsNumeric(txtSCOtherCharges.Text)) Then
+        If (Not IsNumeric(txtSCOtherCharges.Text)) OrElse CDbl(txtSCOtherCharges.Text) < 0 Then
             MsgBox("Value must greater than 0.")
             txtSCOtherCharges.Text = Math.Round(c_SCOtherCharges, 2)
         Else
@@ -277,7 +277,7 @@ Partial Public Class UcRPIncomeAdj
 
     Private Sub txtSCTaxAmount_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSCTaxAmount.Validating
 
-        If CDbl(txtSCTaxAmount.Text) < 0 And (Not IsNumeric(txtSCTaxAmount.Text)) Then
+        If (Not IsNumeric(txtSCTaxAmount.Text)) OrElse CDbl(txtSCTaxAmount.Text) < 0 Then
             MsgBox("Value must greater than 0.")
             txtSCTaxAmount.Text = Math.Round(c_SCTaxAmount, 2)
         Else
@@ -308,7 +308,7 @@ Partial Public Class UcRPIncomeAdj
                                 Else
                                     txtSCNetProceed.Text = Math.Round(CDbl(txtSCTaxExempGrossProceed.Text) + CDbl(txtSCTaxAmount.Text) - CDbl(txtSCOtherCharges.Text), 2)
                                 End If
-
+                                CountTheBalancing()
                         End Select
                     Else
                         If c_SCTaxAmount > CDbl(txtSCTaxAmount.Text) And CDbl(txtSCTaxAmount.Text) <> 0 Then
@@ -332,7 +332,7 @@ Partial Public Class UcRPIncomeAdj
     ''' </summary>
     Private Sub txtSCIncPur_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtSCIncPur.Validating
 
-        If CDbl(txtSCIncPur.Text) < 0 And (Not IsNumeric(txtSCIncPur.Text)) Then
+        If (Not IsNumeric(txtSCIncPur.Text)) OrElse CDbl(txtSCIncPur.Text) < 0 Then
             MsgBox("Value must greater than 0.")
             txtSCIncPur.Text = Math.Round(c_SCIncPur, 2)
         Else
