@@ -150,7 +150,7 @@ Public Class UCRPInvEvent
         Me.gcPrice.DataSource = Me.DTView
         Me.gvColActCode.ColumnEdit = Me.RepositoryItemComboBoxActCode
         Me.gvColExDate.ColumnEdit = Me.RepositoryItemDateEdit1
-        Me.gvColExDate.ColumnEdit = Me.RepositoryItemDateEdit1
+        Me.gvColExpiryDate.ColumnEdit = Me.RepositoryItemDateEdit1
 
         'Event Type
         Dim DrEvt As DataRow
@@ -432,15 +432,15 @@ Public Class UCRPInvEvent
                 DR.CPContactPerson = Me.txtContactPerson.Text
                 DR.CPTel = Me.txtTel.Text
                 DR.CPEmail = Me.txtEmail.Text
-                DR.DateEx = Me.DTView(li).Item("DateEx")
-                DR.ExpiryDate = Me.DTView(li).Item("ExpiryDate")
-                DR.EventName = Me.DTView(li).Item("EventName")
-                DR.qActionCode = Me.DTView(li).Item("qActionCode")
-                DR.Description = Me.DTView(li).Item("Description")
+                DR("DateEx") = Me.DTView(li).Item("DateEx")
+                DR("ExpiryDate") = Me.DTView(li).Item("ExpiryDate")
+                DR("EventName") = Me.DTView(li).Item("EventName")
+                DR("qActionCode") = Me.DTView(li).Item("qActionCode")
+                DR("Description") = Me.DTView(li).Item("Description")
                 ' A row with no main ID is given its zero-based position in the grid as its ID, so
                 ' the third row of a new group is sent as "2"; rows that were loaded keep their
                 ' stored ID.
-                If String.IsNullOrEmpty(Me.DTView(li).Item("qEventMainID")) Then
+                If String.IsNullOrEmpty(Convert.ToString(Me.DTView(li).Item("qEventMainID"))) Then
                     DR.qEventMainID = CStr(li)
                 Else
                     DR.qEventMainID = Me.DTView(li).Item("qEventMainID")
