@@ -22,6 +22,8 @@ Partial Public Class UCRPMultiPurposeCorpExe
         Dim v_ErrMsg As String = ""
         Dim j As Integer
 
+        r_bImport = False
+
         Try
             'set sheet name
             v_SheetName = "Events"
@@ -160,6 +162,7 @@ Partial Public Class UCRPMultiPurposeCorpExe
 
             'Import without blank records
             ImportProcess("EQT", MS_Wb.Sheets(v_SheetName), v_RecCount)
+            r_bImport = True
 
             xlApp.DisplayAlerts = False
             xlApp.Workbooks.Close()
