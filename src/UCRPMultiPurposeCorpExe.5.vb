@@ -12,10 +12,10 @@ Partial Public Class UCRPMultiPurposeCorpExe
 
     Private Function GetMaxRecord(Optional ByVal v_ObjSheet As Excel.Worksheet = Nothing) As Integer
         Try
-            ' CountA counts every non-empty cell in column B, including the header. The result is
-            ' used as the last row number, so a gap in column B cuts off trailing rows. If the
+            ' The last non-empty cell in column B, found upward from the sheet's bottom row, gives
+            ' the last row number, so gaps in column B do not cut off trailing rows. If the
             ' exception is swallowed, the function returns 0 and the import loop does not run.
-            Dim ov_iMaxRec As Integer = xlApp.WorksheetFunction.CountA(v_ObjSheet.Range("B:B"))
+            Dim ov_iMaxRec As Integer = v_ObjSheet.Cells(v_ObjSheet.Rows.Count, 2).End(Excel.XlDirection.xlUp).Row
             Return ov_iMaxRec
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -53,7 +53,7 @@ Partial Public Class UCRPMultiPurposeCorpExe
                     If cellCol > dt.Columns.Count Then
                         Exit For
                     End If
-                    dr(cellCol - 1) = obCell.value
+                    If obCell.value IsNot Nothing Then dr(cellCol - 1) = obCell.value
 
                 Next
                 dt.Rows.Add(dr)

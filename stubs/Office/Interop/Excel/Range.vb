@@ -80,6 +80,29 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
+        ''' <summary>The cell Ctrl+Up (or Ctrl+Down) reaches from the range's first cell: the end of the filled
+        ''' block it stands in, or else the next filled cell of its column (the sheet's edge when there is none).</summary>
+        Public ReadOnly Property [End](Direction As XlDirection) As Range
+            Get
+                Dim stepBy = If(Direction = XlDirection.xlUp, -1, 1)
+                Dim edge = If(stepBy < 0, 1, Worksheet.MaxRows)
+                Dim r = Row1
+                If r <> edge AndAlso Sheet.GetValue(r, Col1) IsNot Nothing AndAlso Sheet.GetValue(r + stepBy, Col1) IsNot Nothing Then
+                    While r <> edge AndAlso Sheet.GetValue(r + stepBy, Col1) IsNot Nothing
+                        r += stepBy
+                    End While
+                Else
+                    r = edge
+                    For Each k In Sheet.Values.Keys
+                        Dim kr = 0, kc = 0
+                        Worksheet.SplitKey(k, kr, kc)
+                        If kc = Col1 AndAlso (kr - Row1) * stepBy > 0 AndAlso (kr - r) * stepBy < 0 Then r = kr
+                    Next
+                End If
+                Return Cell(r, Col1)
+            End Get
+        End Property
+
         ''' <summary>Cells, or rows of a Rows range, or columns of a Columns range.</summary>
         Public ReadOnly Property Count As Integer
             Get

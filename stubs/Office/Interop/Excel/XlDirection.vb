@@ -2,5 +2,6 @@
 Namespace Microsoft.Office.Interop.Excel
     Public Enum XlDirection
         xlDown = -4121
+        xlUp = -4162
     End Enum
 End Namespace
