@@ -1034,7 +1034,7 @@ Public Class UCRPOmgeoAdapter
                         GridControlStatus.DataSource = datPA.Union(datPC).Union(datRN_RA).Union(datFA_FN).Union(datF1).ToList
                     End If
 
-                Else
+                ElseIf RgTradeType.SelectedIndex <> 0 Then
 
                     If DTEquity.Count > 0 Then
                         If chkPendingConfirmation.Checked = True AndAlso chkCancelled.Checked AndAlso chkPendingAmendment.Checked AndAlso chkSent.Checked AndAlso chkFailed.Checked Then
