@@ -275,16 +275,20 @@ Partial Public Class UCRPPlacementBatchUpload
     End Sub
 
     Private Sub rgOmnibus_EditValueChanged(sender As Object, e As EventArgs) Handles rgOmnibus.EditValueChanged
-        ' Unlike the office handler, this does not touch ceAutoSettle visibility, which follows
+        ' Like the office handler, this sets ceAutoSettle visibility, which follows
         ' the office choice only.
         If rgOmnibus.SelectedIndex = 0 And rgOffice.SelectedIndex = 0 Then '--- 1
             CasePlacement = 1
+            ceAutoSettle.Visible = True
         ElseIf rgOmnibus.SelectedIndex = 1 And rgOffice.SelectedIndex = 0 Then  '--- 2
             CasePlacement = 2
+            ceAutoSettle.Visible = True
         ElseIf rgOmnibus.SelectedIndex = 0 And rgOffice.SelectedIndex = 1 Then  '--- 3
             CasePlacement = 3
+            ceAutoSettle.Visible = False
         ElseIf rgOmnibus.SelectedIndex = 1 And rgOffice.SelectedIndex = 1 Then  '--- 4
             CasePlacement = 4
+            ceAutoSettle.Visible = False
         End If
 
         If (rgOmnibus.SelectedIndex = -1 Or rgOffice.SelectedIndex = -1) Then
