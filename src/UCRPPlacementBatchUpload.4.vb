@@ -18,6 +18,7 @@ Partial Public Class UCRPPlacementBatchUpload
             If rgType.SelectedIndex = 0 Then
                 Dim DTTrans As DataTable
                 DTTrans = gcPlacement.DataSource
+                If DTTrans IsNot Nothing Then DTTrans = DTTrans.Copy()
                 Dim noError As Boolean = True
                 Dim count As Integer = 0
                 Dim countAAError As Integer = 0
@@ -25,14 +26,15 @@ Partial Public Class UCRPPlacementBatchUpload
                 Dim countCheckMat As Integer = 0
                 Dim dtAAMesg As New _FoAAABreachAprTrnDataTable
                 Dim dtAADetl As New _FoAAABreachDetailTrnDataTable
+                Dim breachRows As New List(Of DataRow)
                 If DTTrans IsNot Nothing Then
                     If DTTrans.Rows.Count > 0 Then
                         'Sum Grid 
                         For Each r As DataRow In DTTrans.Rows
                             ' The percentage typed in the grid (for example 3.5) becomes a
-                            ' fraction (0.035). The change is made on the bound table itself, so
+                            ' fraction (0.035). The change is made on a copy of the bound table, so
                             ' the checks, the breach rows at 153 and the upload at 216 all see the
-                            ' fraction. The template header at 370 ("Rate (%)") relies on this
+                            ' fraction while the grid keeps the typed value. The template header at 370 ("Rate (%)") relies on this
                             ' division.
                             r("rate") = r("rate") / 100
                             If CasePlacement = CasePlacementCategory.FPM Or CasePlacement = CasePlacementCategory.FPE Then
@@ -216,10 +218,10 @@ Partial Public Class UCRPPlacementBatchUpload
                                 End If
 
                                 If Solved Then
-                                    ' The breach ID is written into the grid row before the upload
+                                    ' The breach ID is written into the row before the upload
                                     ' at 216, so the uploaded placement carries it.
                                     r("breachid") = BreachID
-                                    ModClientUtility.SendBreachRequestNotification(BreachID, "CSH", r.Item("fund"), r.Item("stock"))
+                                    breachRows.Add(r)
                                 End If
                             Next
                         End If
@@ -235,8 +237,8 @@ Partial Public Class UCRPPlacementBatchUpload
                         Next
                     End If
                     ' The upload runs before the breach rows are saved at 220. Notifications for
-                    ' breaching rows have already gone out at 203. If this call throws, control
-                    ' goes to the catch, and neither the breach rows nor the temp cleanup at 223
+                    ' breaching rows go out only after that save. If this call throws, control
+                    ' goes to the catch, and neither the breach rows, their notifications nor the temp cleanup at 223
                     ' run.
                     FendarenServices.ProcessingService.UploadAllTypeCashBatchUpload(DTTrans, CasePlacement, True)
                     ShowWaitForm(False)
@@ -246,6 +248,9 @@ Partial Public Class UCRPPlacementBatchUpload
                         If countAAError > 0 Or countCheckMat > 0 Then
                             FendarenServices.LimitEngineService.UpdateBreachAprTrn(dtAAMesg)
                             FendarenServices.LimitEngineService.UpdateBreachDetailTrn(dtAADetl)
+                            For Each br As DataRow In breachRows
+                                ModClientUtility.SendBreachRequestNotification(CStr(br("breachid")), "CSH", br.Item("fund"), br.Item("stock"))
+                            Next
                         End If
                         Dim dtTemp As New FoTempWorkingTrnDataTable
                         ' After upload, the temp working rows for this section are deleted. The
@@ -346,6 +351,8 @@ Partial Public Class UCRPPlacementBatchUpload
                 If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     filepath = dlg.FileName
                 Else
+                    ObjExcel.Quit()
+                    releaseObject(ObjExcel)
                     Return
                 End If
 
@@ -450,6 +457,9 @@ Partial Public Class UCRPPlacementBatchUpload
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            ObjExcel.DisplayAlerts = False
+            ObjExcel.Workbooks.Close()
+            ObjExcel.Quit()
             releaseObject(ObjExcel)
         End Try
     End Sub
