@@ -18,7 +18,7 @@ Partial Public Class UCRPPlacementBatchUpload
         Dim v_strCharCol As String
         For iXC As Integer = 0 To v_DT.Columns.Count - 1
             v_Obj.Cells(v_iHeaderRow, v_iStartCol + iXC).Value = v_DT.Columns(iXC).ColumnName
-            v_strCharCol = GetCharCol(iXC + 1, v_Obj)
+            v_strCharCol = GetCharCol(v_iStartCol + iXC, v_Obj)
 
             ' Types are matched on the upper-cased CLR type name, so "DateTime" becomes
             ' "DATETIME". Columns of any other type keep their existing number format.
@@ -94,6 +94,8 @@ Partial Public Class UCRPPlacementBatchUpload
             v_OpenFileDialog.ShowDialog()
             If v_OpenFileDialog.FileName <> "" And v_OpenFileDialog.FileName <> Nothing Then
                 strFileName = v_OpenFileDialog.FileName
+                appExcel.Quit()
+                releaseObject(appExcel)
                 appExcel = New Microsoft.Office.Interop.Excel.Application()
                 Dim wBook As Workbook
                 Dim wSheet As Worksheet
@@ -165,6 +167,8 @@ Partial Public Class UCRPPlacementBatchUpload
             v_OpenFileDialog.ShowDialog()
             If v_OpenFileDialog.FileName <> "" And v_OpenFileDialog.FileName <> Nothing Then
                 strFileName = v_OpenFileDialog.FileName
+                appExcel.Quit()
+                releaseObject(appExcel)
                 appExcel = New Microsoft.Office.Interop.Excel.Application()
                 Dim wBook As Workbook
                 Dim wSheet As Worksheet
@@ -229,6 +233,8 @@ Partial Public Class UCRPPlacementBatchUpload
             v_OpenFileDialog.ShowDialog()
             If v_OpenFileDialog.FileName <> "" And v_OpenFileDialog.FileName <> Nothing Then
                 strFileName = v_OpenFileDialog.FileName
+                appExcel.Quit()
+                releaseObject(appExcel)
                 appExcel = New Microsoft.Office.Interop.Excel.Application()
 
                 Dim hWnd As New System.IntPtr
@@ -253,6 +259,7 @@ Partial Public Class UCRPPlacementBatchUpload
                 releaseObject(wSheet)
                 releaseObject(wBook)
                 releaseObject(appExcel)
+                appExcel = Nothing
                 ' The cash check runs only when the sheet import passed, so it never sees rows
                 ' that failed validation. Whatever it leaves in v_bIsOK decides whether the grid
                 ' is bound.
@@ -276,9 +283,11 @@ Partial Public Class UCRPPlacementBatchUpload
         Catch ex As Exception
             ShowWaitForm(False)
             ExceptionPolicy.HandleException(ex, "PresentationPolicy")
-            appExcel.Workbooks.Close()
-            appExcel.Quit()
-            releaseObject(appExcel)
+            If appExcel IsNot Nothing Then
+                appExcel.Workbooks.Close()
+                appExcel.Quit()
+                releaseObject(appExcel)
+            End If
         End Try
         releaseObject(appExcel)
     End Sub
@@ -298,6 +307,8 @@ Partial Public Class UCRPPlacementBatchUpload
             v_OpenFileDialog.ShowDialog()
             If v_OpenFileDialog.FileName <> "" And v_OpenFileDialog.FileName <> Nothing Then
                 strFileName = v_OpenFileDialog.FileName
+                appExcel.Quit()
+                releaseObject(appExcel)
                 appExcel = New Microsoft.Office.Interop.Excel.Application()
 
                 Dim hWnd As New System.IntPtr
@@ -322,6 +333,7 @@ Partial Public Class UCRPPlacementBatchUpload
                 releaseObject(wSheet)
                 releaseObject(wBook)
                 releaseObject(appExcel)
+                appExcel = Nothing
 
                 If (v_bIsOK = True) Then
                     CheckCashAvailableFO(v_DT, v_bIsOK)
@@ -343,9 +355,11 @@ Partial Public Class UCRPPlacementBatchUpload
         Catch ex As Exception
             ShowWaitForm(False)
             ExceptionPolicy.HandleException(ex, "PresentationPolicy")
-            appExcel.Workbooks.Close()
-            appExcel.Quit()
-            releaseObject(appExcel)
+            If appExcel IsNot Nothing Then
+                appExcel.Workbooks.Close()
+                appExcel.Quit()
+                releaseObject(appExcel)
+            End If
         End Try
         releaseObject(appExcel)
     End Sub
