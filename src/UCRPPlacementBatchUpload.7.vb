@@ -31,14 +31,14 @@ Partial Public Class UCRPPlacementBatchUpload
                 Case 1, 3
                     ' Or rather than OrElse, so every cell is read. Columns B, D and J are not in
                     ' this check; B was checked above and J is optional.
-                    If ObjSheet.Range("A" & i).Value = Nothing Or ObjSheet.Range("C" & i).Value = Nothing Or ObjSheet.Range("E" & i).Value = Nothing Or ObjSheet.Range("F" & i).Value = Nothing Or ObjSheet.Range("G" & i).Value = Nothing Or ObjSheet.Range("H" & i).Value = Nothing Or ObjSheet.Range("I" & i).Value = Nothing Or ObjSheet.Range("K" & i).Value = Nothing Or ObjSheet.Range("L" & i).Value = Nothing Then
+                    If ObjSheet.Range("A" & i).Value = Nothing Or ObjSheet.Range("C" & i).Value Is Nothing Or ObjSheet.Range("E" & i).Value = Nothing Or ObjSheet.Range("F" & i).Value = Nothing Or ObjSheet.Range("G" & i).Value = Nothing Or ObjSheet.Range("H" & i).Value = Nothing Or ObjSheet.Range("I" & i).Value = Nothing Or ObjSheet.Range("K" & i).Value = Nothing Or ObjSheet.Range("L" & i).Value = Nothing Then
                         ShowWaitForm(False)
                         MessageBox.Show("Column A-L: Empty value found at Row " & i.ToString & ". " & vbCrLf & "Please check again.", "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         b_import = False
                         Exit Sub
                     End If
                 Case 2, 4
-                    If ObjSheet.Range("C" & i).Value = Nothing Or ObjSheet.Range("E" & i).Value = Nothing Or ObjSheet.Range("F" & i).Value = Nothing Or ObjSheet.Range("G" & i).Value = Nothing Or ObjSheet.Range("H" & i).Value = Nothing Or ObjSheet.Range("I" & i).Value = Nothing Or ObjSheet.Range("K" & i).Value = Nothing Or ObjSheet.Range("L" & i).Value = Nothing Then
+                    If ObjSheet.Range("C" & i).Value Is Nothing Or ObjSheet.Range("E" & i).Value = Nothing Or ObjSheet.Range("F" & i).Value = Nothing Or ObjSheet.Range("G" & i).Value = Nothing Or ObjSheet.Range("H" & i).Value = Nothing Or ObjSheet.Range("I" & i).Value = Nothing Or ObjSheet.Range("K" & i).Value = Nothing Or ObjSheet.Range("L" & i).Value = Nothing Then
                         ShowWaitForm(False)
                         MessageBox.Show("Column B-L: Empty value found at Row " & i.ToString & ". " & vbCrLf & "Please check again.", "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         b_import = False
