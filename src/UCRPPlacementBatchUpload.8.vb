@@ -406,6 +406,7 @@ Partial Public Class UCRPPlacementBatchUpload
                 btnUpload.Enabled = True
                 ShowWaitForm(False)
             Else
+                gcCshTrn.DataSource = DTCashRev
                 ShowWaitForm(False)
 
                 MessageBox.Show("No Data found.")
