@@ -470,7 +470,7 @@ Partial Class UCRPRepoUpliftmentScr
         Me.rgMMType.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgMMType.Properties.Appearance.Options.UseBackColor = True
         Me.rgMMType.Properties.Columns = 2
-        Me.rgMMType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Repo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Fixed Deposit")})
+        Me.rgMMType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Repo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Fixed Deposit")})
         Me.rgMMType.Size = New System.Drawing.Size(225, 35)
         ToolTipTitleItem1.Text = "Money Market Type"
         ToolTipItem1.LeftIndent = 6
