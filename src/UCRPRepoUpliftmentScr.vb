@@ -394,7 +394,7 @@ Public Class UCRPRepoUpliftmentScr
 
                 ' Unchecks the row checked before, so at most one row stays checked. The row
                 ' handle is kept in iCheckedRowIndex, which starts at -1.
-                Dim iOld_CheckedRowIndex = dv.GetRowHandle(iCheckedRowIndex)
+                Dim iOld_CheckedRowIndex = iCheckedRowIndex
                 dv.SetRowCellValue(iOld_CheckedRowIndex, "chkUplift", False)
 
                 iCheckedRowIndex = e.RowHandle
