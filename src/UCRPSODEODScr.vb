@@ -162,7 +162,7 @@ Public Class UcRPSODEODScr
                 End If
             End If
             ' The run is synchronous, so input stays locked until RunProcess re-enables it. If it
-            ' throws, the catch below re-enables it instead.
+            ' throws, its own catch re-enables it.
             EnableControl(False)
             RunProcess()
         Catch ex As Exception
@@ -287,10 +287,10 @@ Public Class UcRPSODEODScr
                 BtnUploadFile.Visible = False
             Else
                 BtnMIDENOCustodianDataImport.Visible = False
-                BtnCheckTran.Visible = True
-                BtnTargetEOD.Visible = True
-                BtnSecLossMonitoring.Visible = True
-                BtnUploadFile.Visible = True
+                BtnCheckTran.Visible = sScrType <> "ADHOC"
+                BtnTargetEOD.Visible = sScrType <> "ADHOC"
+                BtnSecLossMonitoring.Visible = sScrType <> "ADHOC"
+                BtnUploadFile.Visible = sScrType <> "ADHOC"
             End If
             ' Changing the index raises CmbCycle_EditValueChanged, which refreshes cycle status
             ' and the grid. Setting it to an index it already holds raises nothing.
@@ -489,7 +489,7 @@ Public Class UcRPSODEODScr
                     dtSODEODProcess = FendarenServices.SDFSODEODService.GetSODEODProcessTypeDesc(CmbProcessTypeID.EditValue.ToString)
                     ' An ad hoc process type with no setup row is rejected before any script runs.
                     If dtSODEODProcess.Rows.Count = 0 Then
-                        XtraMessageBox.Show("Unable to get SOD EOD Flag for Ad Hoc Process: " + RadioGrpProcess.EditValue.ToString, "Unable to Proceed SOD|EOD", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        XtraMessageBox.Show("Unable to get SOD EOD Flag for Ad Hoc Process: " + CmbProcessTypeID.EditValue.ToString, "Unable to Proceed SOD|EOD", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         EnableControl(True)
                         Exit Sub
                     End If
@@ -611,6 +611,7 @@ Public Class UcRPSODEODScr
                 EnableControl(True)
             End If
         Catch ex As Exception
+            EnableControl(True)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
@@ -623,7 +624,7 @@ Public Class UcRPSODEODScr
             BtnRun.Enabled = v_bLock
             RadioGrpProcess.Enabled = v_bLock
             CmbCycle.Enabled = v_bLock
-            ChkSkip.Enabled = v_bLock
+            ChkSkip.Enabled = v_bLock AndAlso Not (Convert.ToString(RadioGrpProcess.EditValue) = "EOD" AndAlso CBool(FendarenServices.UtilityService.GetCompanySetting("AutoSettleALLProduct")))
             ChkSkip2.Enabled = v_bLock
             BtnCheckHolding.Enabled = v_bLock
             BtnCheckTran.Enabled = v_bLock
@@ -824,6 +825,7 @@ Public Class UcRPSODEODScr
                 Init()
             End If
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
