@@ -221,13 +221,15 @@ Partial Public Class UCRPTradeMatchingList
                             DT(i)("Status") = "Pending"
                         End If
 
-                        ' The unmapped-code table is rebuilt inside the loop, and only for brokers
-                        ' that end up Ready or Pending.
-                        Me.DTUnMap = New DataTable
-                        Me.DTUnMap.TableName = "UnMapDT"
-                        Me.DTUnMap.Columns.Add(New DataColumn("Type", GetType(String)))
-                        Me.DTUnMap.Columns.Add(New DataColumn("Code", GetType(String)))
-                        Me.DTUnMap.Columns.Add(New DataColumn("Value", GetType(String)))
+                        ' The unmapped-code table is built once, and only for brokers that end up
+                        ' Ready or Pending. Rows from every such broker are kept.
+                        If Me.DTUnMap Is Nothing OrElse Not Me.DTUnMap.Columns.Contains("Type") Then
+                            Me.DTUnMap = New DataTable
+                            Me.DTUnMap.TableName = "UnMapDT"
+                            Me.DTUnMap.Columns.Add(New DataColumn("Type", GetType(String)))
+                            Me.DTUnMap.Columns.Add(New DataColumn("Code", GetType(String)))
+                            Me.DTUnMap.Columns.Add(New DataColumn("Value", GetType(String)))
+                        End If
 
                         Dim DTQMPTran As New CTM_WCFImportTran.CTM.CTMPositionTrnDataTable
                         DTQMPTran = FendarenServiceRef.FendarenServices.CTM_WCFImportTranService.GetTransactionByBrokerClientTradeDateCycle(DT(i).BICCode, sMYCTM_BIC, DtTradeDate.DateTime.Date, CmbLocalForeign.SelectedIndex)
