@@ -209,10 +209,10 @@ Public Class FormRadarStockDealingInstruction
         For Each dbName In myGetConnInfo
             Dim myGetConnInfoDetail As String
             Dim myGetConnInfoFinal As String
-            ' Only the text after the last "=" is kept and trimmed, so a value that itself
-            ' contains "=" keeps only its final segment. Keys that match no pattern below leave
+            ' Only the text after the first "=" is kept and trimmed, so a value that itself
+            ' contains "=" is kept whole. Keys that match no pattern below leave
             ' their field empty.
-            myGetConnInfoDetail = Trim(dbName.Substring(dbName.LastIndexOf("=") + 1))
+            myGetConnInfoDetail = Trim(dbName.Substring(dbName.IndexOf("=") + 1))
             myGetConnInfoFinal = (myGetConnInfoDetail)
             If (dbName Like "Data Source*") Then
                 dbserver = myGetConnInfoFinal

@@ -177,9 +177,9 @@ Partial Module ModClientUtility
 
             Dim s_ConnInfo() As String = FendarenServices.RadarReportService.GetConnectionInfo
             For i As Integer = 0 To s_ConnInfo.Length - 1
-                ' The value is the text after the last "=", so a value that itself holds "=" is
-                ' cut.
-                sValue = Trim(s_ConnInfo(i).Substring(s_ConnInfo(i).LastIndexOf("="c) + 1))
+                ' The value is the text after the first "=", so a value that itself holds "=" is
+                ' kept whole.
+                sValue = Trim(s_ConnInfo(i).Substring(s_ConnInfo(i).IndexOf("="c) + 1))
                 If s_ConnInfo(i) Like "Data Source*" Then sServer = sValue
                 If s_ConnInfo(i) Like "Initial Catalog*" Then sDatabase = sValue
                 If s_ConnInfo(i) Like "User ID*" Then sUserName = sValue

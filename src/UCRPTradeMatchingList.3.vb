@@ -147,9 +147,9 @@ Partial Public Class UCRPTradeMatchingList
         Dim m_FormatOptions As New PdfRtfWordFormatOptions
 
         For i As Integer = 0 To ConnectionInfo.Length - 1
-            ' Each entry is read as "key=value", keeping the trimmed text after the last "=", e.g.
+            ' Each entry is read as "key=value", keeping the trimmed text after the first "=", e.g.
             ' "Initial Catalog = PortDB" gives "PortDB".
-            s = Trim(ConnectionInfo(i).Substring(ConnectionInfo(i).LastIndexOf("=") + 1))
+            s = Trim(ConnectionInfo(i).Substring(ConnectionInfo(i).IndexOf("=") + 1))
 
             If ConnectionInfo(i) Like "Data Source*" Then
                 ds = s
@@ -191,6 +191,10 @@ Partial Public Class UCRPTradeMatchingList
         Dim form1 As New Form With {
             .WindowState = FormWindowState.Maximized
         }
+        AddHandler form1.FormClosed, Sub(closedSender As Object, closedArgs As FormClosedEventArgs)
+                                         rd.Close()
+                                         rd.Dispose()
+                                     End Sub
         form1.Show()
         form1.Controls.Add(crystalReportViewer1)
     End Sub
