@@ -26,9 +26,8 @@ Partial Public Class UCRPTradeMatchingList
                 Exit Sub
             End If
 
-            ' This delete runs before the status and mapping checks below. A cancelled check
-            ' therefore still leaves it done.
-            FendarenServices.MatchingEngineService.DeleteFoCTMPositionTrnByUnMatched(DtTradeDate.DateTime.Date, CmbLocalForeign.SelectedIndex)
+            ' The delete of unmatched positions runs only after the status and mapping checks
+            ' below. A cancelled check leaves it undone.
 
             For Each i As Integer In broker
                 ' Negative handles from GetSelectedRows are group rows, not data rows, so they are
@@ -68,6 +67,8 @@ Partial Public Class UCRPTradeMatchingList
 
                 End If
             Next
+
+            FendarenServices.MatchingEngineService.DeleteFoCTMPositionTrnByUnMatched(DtTradeDate.DateTime.Date, CmbLocalForeign.SelectedIndex)
 
             Select Case iCTMMode
                 Case 0
@@ -242,7 +243,12 @@ Partial Public Class UCRPTradeMatchingList
                             Else
                                 dt(i)("OFMatch") = "NM"
                             End If
-                            If (dt(i)("QtyMatch") = "M" And dt(i)("GPMatch") = "M" And dt(i)("DealPriceMatch") = "M" And dt(i)("NPMatch") = "M" And dt(i)("BFMatch") = "M" And dt(i)("CFMatch") = "M" And dt(i)("SDMatch") = "M" And dt(i)("GSTMatch") = "M" And dt(i)("OFMatch") = "M") Then
+                            If dt(i).AccInt = dt(i)("AIExt") Then
+                                dt(i)("AIMatch") = "M"
+                            Else
+                                dt(i)("AIMatch") = "NM"
+                            End If
+                            If (dt(i)("QtyMatch") = "M" And dt(i)("GPMatch") = "M" And dt(i)("DealPriceMatch") = "M" And dt(i)("NPMatch") = "M" And dt(i)("BFMatch") = "M" And dt(i)("CFMatch") = "M" And dt(i)("SDMatch") = "M" And dt(i)("GSTMatch") = "M" And dt(i)("OFMatch") = "M" And dt(i)("AIMatch") = "M") Then
                                 dt(i)("MatchStatus") = "M"
                             Else
                                 ' Only net proceeds gets the currency tolerance. A row whose
