@@ -401,12 +401,11 @@ Partial Public Class UCRPTradeMatchingList
                                             FO_Radar_AllocEqt = FendarenServices.RadarStockService.GetFoEqtPositionTrnByqStkTrnID(GridViewMatch.GetRowCellValue(rowHandle, "qAllocationID").ToString)
                                             '1b-1: Loop updating the Allocation Data Table
                                             If Not GridViewMatch.GetRowCellValue(rowHandle, "MatchStatus").ToString = "M" Then
-                                                ' This branch stores the broker's price and gross
-                                                ' proceeds without Math.Abs before the sell flip. A
-                                                ' negative broker value is therefore kept negative
-                                                ' for buys.
-                                                FO_Radar_AllocEqt(0).AlloPrice = CDec(GridViewMatch.GetRowCellValue(rowHandle, "DealPriceExt"))
-                                                FO_Radar_AllocEqt(0).GrossProceed = GridViewMatch.GetRowCellValue(rowHandle, "GPExt")
+                                                ' Prices and proceeds are made positive first, and
+                                                ' then purchases (SP) are negated, as in the
+                                                ' history branch.
+                                                FO_Radar_AllocEqt(0).AlloPrice = Math.Abs(CDec(GridViewMatch.GetRowCellValue(rowHandle, "DealPriceExt")))
+                                                FO_Radar_AllocEqt(0).GrossProceed = Math.Abs(CDec(GridViewMatch.GetRowCellValue(rowHandle, "GPExt")))
                                                 If FO_Radar_AllocEqt(0).qTrnCode = "SP" Then
                                                     FO_Radar_AllocEqt(0).GrossProceed *= -1
                                                 End If
@@ -514,8 +513,8 @@ Partial Public Class UCRPTradeMatchingList
 
                                                 If FoRadar_AllocBo.Rows.Count > 0 Then
 
-                                                    ' This branch copies amounts and pay date but leaves
-                                                    ' TranPrice as booked.
+                                                    ' This branch copies price, amounts and pay date.
+                                                    FoRadar_AllocBo(0).TranPrice = FO_Radar_AllocEqt(i).AlloPrice
                                                     FoRadar_AllocBo(0).SCGrossProceed = FO_Radar_AllocEqt(i).GrossProceed
                                                     FoRadar_AllocBo(0).BrokerageFee = FO_Radar_AllocEqt(i).BrokerageFee
                                                     FoRadar_AllocBo(0).ClearingFee = FO_Radar_AllocEqt(i).ClearingFee
