@@ -126,6 +126,8 @@ Partial Public Class UCRPTradeMatchingList
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
