@@ -195,7 +195,7 @@ Partial Public Class UcRPTransferInOut
         Try
 
             If e.KeyCode = Keys.Escape Then
-                BtnSave.Enabled = True
+                BtnSave.Enabled = Not GridView1.HasColumnErrors
             End If
 
         Catch ex As Exception

@@ -520,6 +520,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             SetColumnError(column, errorText)
         End Sub
 
+        Public ReadOnly Property HasColumnErrors As Boolean
+            Get
+                Return m_ColumnErrors.Count > 0
+            End Get
+        End Property
+
         Public Function GetColumnError(column As GridColumn) As String
             Dim t As String = Nothing
             If column IsNot Nothing AndAlso m_ColumnErrors.TryGetValue(column, t) Then Return t
