@@ -325,6 +325,7 @@ Partial Public Class UCRPUTFDealEntryScr
             ' in the grid are not saved.
             dtWorking.DefaultView.RowFilter = "Remark = 'E' or Remark = 'N'"
             dtReturn = dtWorking.DefaultView.ToTable
+            dtWorking.DefaultView.RowFilter = ""
 
             SaveOrder = FendarenServiceRef.FendarenServices.RadarUTFService.SaveUTFEntry(dtReturn, r_sErrMsg)
 
@@ -520,7 +521,7 @@ Partial Public Class UCRPUTFDealEntryScr
         ' used.
         If sStockcode <> "" Then
             sFundCompanyID = FendarenServiceRef.FendarenServices.RadarUTFService.GetCompanyIDByStockCode(sStockcode)
-        ElseIf cmbEStockCode.EditValue <> "" Then
+        ElseIf cmbEStockCode.EditValue <> "" AndAlso CType(cmbEStockCode.EditValue, String) <> "ALL" Then
             sFundCompanyID = FendarenServiceRef.FendarenServices.RadarUTFService.GetCompanyIDByStockCode(CType(cmbEStockCode.EditValue, String))
         Else
             sFundCompanyID = "%%"
