@@ -86,9 +86,8 @@ Partial Public Class UCRPUTFDealEntryScr
                         gv.SetRowCellValue(e.RowHandle, "SCNetProceed", gv.GetRowCellValue(e.RowHandle, "SCNetInvAmt"))
                     End If
                 Case "UPFrCharAmt", "CpgUpFrAmt", "OtherFee", "ServiceFee", "VAT"
-                    ' The country comes from the stock chosen in cmbEStockCode, not from the row's
-                    ' qStockCode.
-                    Dim sCountryID As String = FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAASecuritySdf", "qStockCode", cmbEStockCode.EditValue, "")
+                    ' The country comes from the row's qStockCode.
+                    Dim sCountryID As String = FendarenServices.UtilityService.GetDesc("qCountryID", "aaAAASecuritySdf", "qStockCode", gv.GetRowCellValue(e.RowHandle, "qStockCode"), "")
                     ' Each of the four tax parts is rounded in the settlement currency on its own,
                     ' so the sum can differ from rounding the total. IIf evaluates both branches,
                     ' so the fixed-amount lookups run even when the base is zero; only their
@@ -97,8 +96,9 @@ Partial Public Class UCRPUTFDealEntryScr
                         FendarenServices.UtilityService.CurrencyRound(IIf((gv.GetRowCellValue(e.RowHandle, "UPFrCharAmt") + gv.GetRowCellValue(e.RowHandle, "CpgUpFrAmt")) = 0, 0, FendarenServices.UtilityService.GetTaxFixAmtByTaxCodeNDate("UPF", gv.GetRowCellValue(e.RowHandle, "ValueDate"), sCountryID, gv.GetRowCellValue(e.RowHandle, "qFundCode"), gv.GetRowCellValue(e.RowHandle, "qStockCode"), gv.GetRowCellValue(e.RowHandle, "qCPCode"))), gv.GetRowCellValue(e.RowHandle, "SettCurrency")) +
                         FendarenServices.UtilityService.CurrencyRound(gv.GetRowCellValue(e.RowHandle, "ServiceFee") * FendarenServices.UtilityService.GetTaxRateByTaxCodeNDate("USF", gv.GetRowCellValue(e.RowHandle, "ValueDate"), sCountryID, gv.GetRowCellValue(e.RowHandle, "qFundCode"), gv.GetRowCellValue(e.RowHandle, "qStockCode"), gv.GetRowCellValue(e.RowHandle, "qCPCode")), gv.GetRowCellValue(e.RowHandle, "SettCurrency")) +
                         FendarenServices.UtilityService.CurrencyRound(IIf(gv.GetRowCellValue(e.RowHandle, "ServiceFee") = 0, 0, FendarenServices.UtilityService.GetTaxFixAmtByTaxCodeNDate("USF", gv.GetRowCellValue(e.RowHandle, "ValueDate"), sCountryID, gv.GetRowCellValue(e.RowHandle, "qFundCode"), gv.GetRowCellValue(e.RowHandle, "qStockCode"), gv.GetRowCellValue(e.RowHandle, "qCPCode"))), gv.GetRowCellValue(e.RowHandle, "SettCurrency"))
-                    ' The tax computed above takes the place of the VAT cell here, unlike
-                    ' dTotalCharges.
+                    ' The tax computed above is written to the VAT cell and takes its place here,
+                    ' unlike dTotalCharges.
+                    If e.Column.FieldName <> "VAT" Then gv.SetRowCellValue(e.RowHandle, "VAT", dTax)
                     gv.SetRowCellValue(e.RowHandle, "SCNetInvAmt", gv.GetRowCellValue(e.RowHandle, "SCGrossProceed") - ((gv.GetRowCellValue(e.RowHandle, "UPFrCharAmt") + gv.GetRowCellValue(e.RowHandle, "CpgUpFrAmt") + gv.GetRowCellValue(e.RowHandle, "OtherFee") + gv.GetRowCellValue(e.RowHandle, "ServiceFee") + dTax) * iAction))
                     If iTrnAction = 1 Then
                         gv.SetRowCellValue(e.RowHandle, "UnitFaceValue", Math.Round((gv.GetRowCellValue(e.RowHandle, "SCNetInvAmt") / gv.GetRowCellValue(e.RowHandle, "TranPrice")), iUnitRounding) * -1)
