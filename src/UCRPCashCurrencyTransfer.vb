@@ -668,11 +668,11 @@ Public Class UCRPCashCurrencyTransfer
                Trim(cmbCurrencyCode.Text) <> "" AndAlso _
                Trim(cmbFI.Text) <> "" AndAlso _
                Trim(txtBankAccNo.Text) <> "" AndAlso _
-               Trim(CalcAmount.Value) <> "" AndAlso _
+               Trim(CalcAmount.Text) <> "" AndAlso _
                Trim(cmbCurrencyCodeFor.Text) <> "" AndAlso _
                Trim(cmbFIFor.Text) <> "" AndAlso _
                Trim(txtBankAccNoFor.Text) <> "" AndAlso _
-               Trim(CalcAmountFor.Value) <> "" AndAlso _
+               Trim(CalcAmountFor.Text) <> "" AndAlso _
                Not (Trim(calcExchgRateFor.Value) = "" Or Trim(calcExchgRateFor.Value) = 0) Then
                 If rgTransfer.SelectedIndex = 0 Then
                     If txtSign.Text = "+" AndAlso txtSignFor.Text = "-" Then

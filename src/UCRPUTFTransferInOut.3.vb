@@ -416,8 +416,8 @@ Partial Public Class UcRPUTFTransferInOut
         Try
 
             ValidateEntry = True
-            If Trim(cmbFundCode.Text) <> "" AndAlso Trim(cmbStockCode.Text) <> "" AndAlso Trim(CalcAmount.Value) <> "" AndAlso Trim(CalcPrice.Value) <> "" _
-               AndAlso Trim(CalcUFV.Value) <> "" AndAlso Trim(dtpTradeDt.DateTime) <> "" AndAlso Trim(dtpValueDt.DateTime) <> "" Then
+            If Trim(cmbFundCode.Text) <> "" AndAlso Trim(cmbStockCode.Text) <> "" AndAlso Trim(CalcAmount.Text) <> "" AndAlso Trim(CalcPrice.Text) <> "" _
+               AndAlso Trim(CalcUFV.Text) <> "" AndAlso Trim(dtpTradeDt.DateTime) <> "" AndAlso Trim(dtpValueDt.DateTime) <> "" Then
                 ' A master ID is required only for a transfer-out (index 1), since that names
                 ' the lot being moved.
                 If rgTransferType.SelectedIndex = 1 Then

@@ -579,11 +579,11 @@ Public Class UcRPFXForward
                Trim(CStr(dtpSpotDate.DateTime)) <> "" AndAlso _
                Trim(cmbFundCode.Text) <> "" AndAlso _
                Trim(cmbFI.Text) <> "" AndAlso _
-               Trim(CalcWSAmt1.Value) <> "" AndAlso _
+               Trim(CalcWSAmt1.Text) <> "" AndAlso _
                Trim(cmbCurr1.Text) <> "" AndAlso _
                Trim(cmbCurr2.Text) <> "" AndAlso _
-               Trim(CalcRetailRate.Value) <> "" AndAlso _
-               Trim(CalcRetailAmt2.Value) <> "" Then
+               Trim(CalcRetailRate.Text) <> "" AndAlso _
+               Trim(CalcRetailAmt2.Text) <> "" Then
                 If (ValidateEntry = True) Then
                     Exit Function
                 End If
