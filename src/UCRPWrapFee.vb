@@ -245,7 +245,8 @@ Public Class UCRPWrapFee
                     If FendarenServices.ProcessingService.GenWrapFeeAccrual(cmbFundGrp.EditValue, dtpEndDate.EditValue, 1, "N", CDate(dtpEndDate.EditValue), 0.0, cmbFundCoID.EditValue, dtpPostDate.EditValue) = True Then
                         ShowWaitForm(False)
                         DevExpress.XtraEditors.XtraMessageBox.Show("Process Done!", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
-
+                    Else
+                        ShowWaitForm(False)
                     End If
 
                     LoadAccrualData()
