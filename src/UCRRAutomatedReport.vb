@@ -19,7 +19,7 @@ Public Class UCRRAutomatedReport
 
         dtUnGroup = QuickDTColumn(dtUnGroup, "AWT_ID,INT,-1|AWT_AW_ID|AWT_Title")
         dtUnGroup = New FendarenServiceRef.RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
-        dtUnGroup = FendarenServices.UtilityService.GetLookUpData("AWT_AW_ID|AWT_AW_ID|AWT_Title", "_ReportWizardTree")
+        dtUnGroup = FendarenServices.UtilityService.GetLookUpData("AWT_ID|AWT_AW_ID|AWT_Title", "_ReportWizardTree")
         With ListUnGroup
             .DataSource = dtUnGroup
             ' Column 0 becomes the value and column 1 the shown text, so the field order in the
@@ -93,6 +93,7 @@ Public Class UCRRAutomatedReport
             Dim tmp = New FormRRAutoParam()
             tmp.GetParamCrystalReport(ListGroup.Items.Item(icount))
             tmp.ShowDialog()
+            tmp.Dispose()
         Next
 
     End Sub
