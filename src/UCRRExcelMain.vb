@@ -237,6 +237,7 @@ Public Class UCRRExcelMain
                                 Loop
 
                                 locFile.Close()
+                                StreamFile.Close()
                                 ListBoxActionLog.Items.Add(rptFilename & " downloaded to " & Path.Combine(sCrysRepDwnLoadPath, rptFilename))
                                 ListBoxActionLog.Update()
                             End Using
@@ -517,6 +518,7 @@ Public Class UCRRExcelMain
                     Loop
 
                     locFile.Close()
+                    streamMainFendarenXla.Close()
                     ListBoxActionLog.Items.Add("Fendaren.xla downloaded to " & Path.Combine(sCrysRepDwnLoadPath, "Fendaren.xla"))
                     ListBoxActionLog.Update()
                 End Using
@@ -542,6 +544,7 @@ Public Class UCRRExcelMain
                     Loop
 
                     locFile.Close()
+                    streamNewFendarenXla.Close()
                     ListBoxActionLog.Items.Add("newFendaren.xla downloaded to " & Path.Combine(sCrysRepDwnLoadPath, "newFendaren.xla"))
                     ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                     ListBoxActionLog.Update()
@@ -566,6 +569,7 @@ Public Class UCRRExcelMain
                     Loop
 
                     locFile.Close()
+                    streammasterXla.Close()
                     ListBoxActionLog.Items.Add("MasterSource.xla downloaded to " & Path.Combine(sCrysRepDwnLoadPath, "MasterSource.xla"))
                     ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                     ListBoxActionLog.Update()
@@ -606,6 +610,7 @@ Public Class UCRRExcelMain
                     Loop
 
                     locFile.Close()
+                    streamXllAddin.Close()
                     ListBoxActionLog.Items.Add("xllAddin.zip downloaded to " & Path.Combine(xllAddinDirectoryPath, "xllAddin.zip"))
                     ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                     ListBoxActionLog.Update()
@@ -688,6 +693,7 @@ Public Class UCRRExcelMain
                                 ListBoxActionLog.TopIndex = ListBoxActionLog.Items.Count - 1
                                 ListBoxActionLog.Update()
                             End If
+                            streamfileRptcrys.Close()
 
                         End If
 
