@@ -37,8 +37,8 @@ Public Class UcRRMain
                 TreeSDF.Nodes.Add(node)
                 CreateSDFTreeNode(DT, node, CInt(DT.DefaultView(i)("AWT_ID")))
                 ' The recursive call leaves the shared view filtered on a child's parent id, so
-                ' the root filter is restored before the next index is read.
-                DT.DefaultView.RowFilter = "AWT_AWT_ID=0"
+                ' the starting filter is restored before the next index is read.
+                DT.DefaultView.RowFilter = If(IsNothing(ov_Type), "AWT_AWT_ID=0", "AWT_Title='" & ov_Type.Replace("'", "''") & "' ")
                 '
             Next
             '
@@ -163,7 +163,7 @@ Public Class UcRRMain
                 ' The web viewer is used only when both settings are present and neither is "0";
                 ' otherwise the report opens in a preview control.
                 If Not String.IsNullOrEmpty(wsAuth) AndAlso Not String.IsNullOrEmpty(wsReportViewer) AndAlso Not wsAuth.Equals("0") AndAlso Not wsReportViewer.Equals("0") Then
-                    Dim frmRRAutoParam As New FormRRAutoParam()
+                    Using frmRRAutoParam As New FormRRAutoParam()
                     Dim rptDoc As ReportDocument
                     frmRRAutoParam.GetParamCrystalReport(e.Node.Tag.ToString, rptDoc, True)
                     frmRRAutoParam.ShowDialog()
@@ -184,6 +184,7 @@ Public Class UcRRMain
                     data = New System.Text.UTF8Encoding().GetBytes(jsonStr)
                     Dim oFrmCrystalWebViewer = New FormRRCrystalReportWebViewer(frmRRAutoParam.GetRptPath, data)
                     oFrmCrystalWebViewer.Show()
+                    End Using
 
                 Else
                     Dim ucPreview As New UCRRReportPreview()
@@ -300,7 +301,7 @@ Public Class UcRRMain
             If e.Button = MouseButtons.Right Then
                 sReportID = CStr(e.Node.Tag)
                 e.Node.ContextMenuStrip = TreeContextMenuStrip
-                e.Node.ContextMenuStrip.Show(e.X, e.Y)
+                e.Node.ContextMenuStrip.Show(TreeSDF, e.Location)
             End If
         End If
     End Sub
@@ -310,18 +311,18 @@ Public Class UcRRMain
     ''' </summary>
     Private Sub TreeContextMenuStrip_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles TreeContextMenuStrip.ItemClicked, AddToTaskToolStripMenuItem.DropDownItemClicked
         Try
-            If TreeSDF.SelectedNode.Tag <> "0" Then
+            If sReportID <> "0" Then
                 Select Case True
                     Case e.ClickedItem Is AddToFavoriteToolStripMenuItem
                         Dim UCFav = CType(GetControlByName("UCWidgetFAV", MainlayOut), UCRRFav)
                         If IsNothing(UCFav) Then
                             UCFav = New UCRRFav
                         End If
-                        UCFav.AddRecord(sender.sourcecontrol.selectedNode.tag, "FAV", "")
+                        UCFav.AddRecord(sReportID, "FAV", "")
                     Case e.ClickedItem Is NewToolStripMenuItem
                         Dim collateParam As New FormCollateParam
                         collateParam.Init(0, Nothing)
-                        collateParam.AddReport(TreeSDF.SelectedNode.Tag)
+                        collateParam.AddReport(sReportID)
                         collateParam.ShowDialog()
                     Case e.ClickedItem Is AddToTaskToolStripMenuItem
                         ' The task list is rebuilt on each open so it reflects the current tasks.
@@ -330,7 +331,7 @@ Public Class UcRRMain
                         Dim collateParam As New FormCollateParam
                         Dim iTask As Integer = TaskID(e.ClickedItem.ToString)
                         collateParam.Init(iTask, "Add")
-                        collateParam.AddReport(TreeSDF.SelectedNode.Tag)
+                        collateParam.AddReport(sReportID)
                         collateParam.ShowDialog()
                 End Select
 
