@@ -173,7 +173,7 @@ Public Class UCRRReportPreview
         End If
     End Sub
     Public Function CheckRepID() As String
-        CheckRepID()
+        Return sRptID
 
     End Function
 
@@ -267,6 +267,8 @@ Public Class UCRRReportPreview
             ShowWaitForm(False)
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ShowWaitForm(False)
         End Try
     End Sub
 
@@ -518,7 +520,13 @@ Public Class UCRRReportPreview
         If isPdfExport AndAlso isProtectedReport Then
             Dim tokenOverride As String = Nothing
             Dim tokenRequiresAttention As Boolean = False
-            Dim generatedPassword As String = GeneratePassword(tokenOverride, tokenRequiresAttention)
+            Dim generatedPassword As String
+            Try
+                generatedPassword = GeneratePassword(tokenOverride, tokenRequiresAttention)
+            Catch ex As Exception
+                MessageBox.Show($"Failed to generate PDF password: {ex.Message}", "Export Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             ' On Yes the debug text is also put on the clipboard. Clipboard errors are ignored, so
             ' the details dialog still appears.
             If tokenRequiresAttention AndAlso MessageBox.Show("Password generation needs attention (token likely '0000' or missing qFundCode). View debug details?", "Password Debug", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
@@ -534,9 +542,20 @@ Public Class UCRRReportPreview
             ' The prompt shows the password itself, and this is the only place the user sees it.
             ' Answering No writes an unprotected PDF.
             Dim usePasswordDialog As DialogResult = MessageBox.Show($"Do you want to set '{generatedPassword}' as password?", "Set PDF Password", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            ' Export errors here are not caught in this method. When that happens the temp file is
-            ' left in place.
-            reportDocument.Export(myExportOptions)
+            ' Export errors here are shown to the user, and any partial temp file is removed.
+            Try
+                reportDocument.Export(myExportOptions)
+            Catch ex As Exception
+                MessageBox.Show($"Failed to export PDF: {ex.Message}", "Export Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Try
+                    If File.Exists(tempPdfPath) Then
+                        File.SetAttributes(tempPdfPath, FileAttributes.Normal)
+                        File.Delete(tempPdfPath)
+                    End If
+                Catch
+                End Try
+                Exit Sub
+            End Try
 
             Try
                 If usePasswordDialog = DialogResult.Yes Then
