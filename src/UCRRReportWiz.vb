@@ -89,8 +89,10 @@ Public Class UCRRReportWiz
         Dim oAA As New ReportDesigner
         Dim TempDs(0) As DataTable
         ' A row still in Added state exists only on the client, so the designer is opened only for
-        ' a saved template. This needs a DataTable as DataSource and a valid ItemIndex.
-        If DirectCast(cmbRptName.Properties.DataSource, DataTable).AsEnumerable().ElementAtOrDefault(cmbRptName.ItemIndex).RowState <> DataRowState.Added Then
+        ' a saved template. A name with no row in the lookup list is treated as unsaved.
+        Dim dtName As DataTable = TryCast(cmbRptName.Properties.DataSource, DataTable)
+        Dim drName As DataRow = If(dtName Is Nothing, Nothing, dtName.AsEnumerable().ElementAtOrDefault(cmbRptName.ItemIndex))
+        If drName IsNot Nothing AndAlso drName.RowState <> DataRowState.Added Then
             oAA.OpenDesigner(CStr(cmbRptName.EditValue))
         Else
             MessageBox.Show(MYLanguage.Str_SaveBeforeDesign, MYLanguage.Str_SaveToProceed, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -264,6 +266,7 @@ Public Class UCRRReportWiz
                 gOBJ.RefreshDataSource()
                 form.Controls.Add(gOBJ)
                 form.ShowDialog()
+                form.Dispose()
             End If
 
         Catch Ex As Exception
