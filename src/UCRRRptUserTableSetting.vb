@@ -76,6 +76,7 @@ Public Class UCRRRptUserTableSetting
                     End If
                 Catch ex As Exception
                     oTran.Dispose()
+                    Throw
                 End Try
 
 
