@@ -35,9 +35,13 @@ Public Class UCRRURDataSourceAlias
         col_Settings = FendarenServices.RadarReportService.GetProcSetting(sProcName)
         Dim RptStandardSetting As New RptStandardSetting
         RptStandardSetting.PrepareDT(col_Settings, Nothing, dt, Nothing, Nothing, False, False, 0)
+        Dim dtAlias As New DataTable
+        dtAlias.Columns.Add(GridColumn1.FieldName)
+        dtAlias.Columns.Add(GridColumn2.FieldName)
         For i As Integer = 0 To dt.Columns.Count - 1
-            dt.NewRow()
+            dtAlias.Rows.Add(dt.Columns(i).ColumnName)
         Next
+        grd.DataSource = dtAlias
     End Sub
 
 #End Region
