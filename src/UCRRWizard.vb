@@ -140,7 +140,7 @@ Public Property pReportName() As String
     Private Sub DropDowmForType(v_obj As Object)
         Dim myTable As New DataTable
         myTable.TableName = "DT"
-        ModClientUtility.QuickDTColumn(myTable, MYLanguage.Col_Reference & "|" & MYLanguage.Col_Description)
+        ModClientUtility.QuickDTColumn(myTable, "Reference|Description")
         With myTable
             .Rows.Add("D", MYLanguage.Str_Data)
             .Rows.Add("L", MYLanguage.Str_LookUp)
@@ -247,7 +247,7 @@ Public Property pReportName() As String
                     ' The file is copied only when the picked file is not already in the store.
                     ' Any existing copy is deleted first, because File.Copy without overwrite
                     ' throws when the target exists.
-                    If baseRptPath & OpenFileDialog1.SafeFileName <> OpenFileDialog1.FileName AndAlso CopyFromShareFolder Then
+                    If Not String.Equals(baseRptPath & OpenFileDialog1.SafeFileName, OpenFileDialog1.FileName, StringComparison.OrdinalIgnoreCase) AndAlso CopyFromShareFolder Then
                         If (IO.File.Exists(baseRptPath & OpenFileDialog1.SafeFileName)) Then
                             IO.File.Delete(baseRptPath & OpenFileDialog1.SafeFileName)
                         End If
@@ -261,6 +261,7 @@ Public Property pReportName() As String
                     End If
                     ' Parameters are read from the picked file, not from the store copy.
                     GetParamName(sFileType, CmbRptID.Text)
+                    ApplyUIText()
 
                     BtnSave.Enabled = True
                     BtnDelete.Enabled = True
@@ -268,7 +269,7 @@ Public Property pReportName() As String
                 Case "XLS", "XLSX", "XLSM"
                     BtnSave.Enabled = True
                     BtnDelete.Enabled = True
-                    If baseRptPath & OpenFileDialog1.SafeFileName <> OpenFileDialog1.FileName AndAlso CopyFromShareFolder Then
+                    If Not String.Equals(baseRptPath & OpenFileDialog1.SafeFileName, OpenFileDialog1.FileName, StringComparison.OrdinalIgnoreCase) AndAlso CopyFromShareFolder Then
                         If (IO.File.Exists(baseRptPath & OpenFileDialog1.SafeFileName)) Then
                             IO.File.Delete(baseRptPath & OpenFileDialog1.SafeFileName)
                         End If
@@ -279,7 +280,7 @@ Public Property pReportName() As String
                         End Using
                     End If
                 Case "REPX"
-                    If baseRptPath & OpenFileDialog1.SafeFileName <> OpenFileDialog1.FileName AndAlso CopyFromShareFolder Then
+                    If Not String.Equals(baseRptPath & OpenFileDialog1.SafeFileName, OpenFileDialog1.FileName, StringComparison.OrdinalIgnoreCase) AndAlso CopyFromShareFolder Then
                         If (IO.File.Exists(baseRptPath & OpenFileDialog1.SafeFileName)) Then
                             IO.File.Delete(baseRptPath & OpenFileDialog1.SafeFileName)
                         End If
@@ -303,7 +304,7 @@ Public Property pReportName() As String
     ''' <summary>
     ''' Grid rows are written back into the existing arrays by index, so the arrays must already
     ''' hold at least as many entries as the table has rows. If an exception occurs, its message is
-    ''' shown and the join below still runs on whatever was copied.
+    ''' shown and the exception is passed on to the caller, so no join runs.
     ''' </summary>
     Private Sub TableToString(v_DT As DataTable)
         sCaption = ""
@@ -325,6 +326,7 @@ Public Property pReportName() As String
             Next i
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
         ' The joined strings use "|" as the separator, the same one ConvertToArray splits on. For
         ' example, {"A","B",""} joins to "A|B|".
@@ -569,6 +571,8 @@ Public Property pReportName() As String
             Next
         End If
 
+        cryRpt.Close()
+        cryRpt.Dispose()
         ArrayToTable()
     End Sub
     ''' <summary>
@@ -751,7 +755,7 @@ MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.Yes Then
     ''' offers to create the record.
     ''' </summary>
     Public Sub AutoOpen(v_sRepID As String)
-        LoadCMB(Nothing, "qRepID='" & Replace(v_sRepID, "'", "''") & "'")
+        LoadCMB(v_sRepID, "qRepID='" & Replace(v_sRepID, "'", "''") & "'")
         CmbRptID.ItemIndex = 0
     End Sub
     Private Sub cmbSubSearch_ProcessNewValue(sender As Object, e As ProcessNewValueEventArgs) Handles cmbSubSearch.ProcessNewValue
