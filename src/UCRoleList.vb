@@ -10,8 +10,9 @@ Public Class UCRoleList
     ''' </summary>
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim FrmRole As New FormRole
-            FrmRole.ShowDialog()
+            Using FrmRole As New FormRole
+                FrmRole.ShowDialog()
+            End Using
             FillGrid()
         Catch objFaultExp As FaultException
             ' Only WCF faults are caught here, and the presentation policy decides whether the
@@ -25,9 +26,10 @@ Public Class UCRoleList
             ' Negative row handles mean there is no focused data row, so GetDataRow is only called
             ' for a real row.
             If GridUC1._GridView.FocusedRowHandle > -1 Then
-                Dim FrmRole As New FormRole
-                FrmRole.Set_RoleID(GridUC1._GridView.GetDataRow(GridUC1._GridView.FocusedRowHandle).Item("qRoleID").ToString)
-                FrmRole.ShowDialog()
+                Using FrmRole As New FormRole
+                    FrmRole.Set_RoleID(GridUC1._GridView.GetDataRow(GridUC1._GridView.FocusedRowHandle).Item("qRoleID").ToString)
+                    FrmRole.ShowDialog()
+                End Using
                 FillGrid()
             End If
         Catch objFaultExp As FaultException
@@ -80,8 +82,9 @@ Public Class UCRoleList
                             txScope.Complete()
                         Catch ex As Exception
                             ' Leaving the scope without Complete rolls it back. The exception is
-                            ' not rethrown, so the grid reload below still runs.
+                            ' rethrown, so the grid reload below does not run.
                             txScope.Dispose()
+                            Throw
                         End Try
                     End Using
                 End If
