@@ -144,7 +144,7 @@ Public Class UCSecurityMarginCatList
 
     Private Sub BtnUpload_Click(sender As Object, e As EventArgs) Handles BtnUpload.Click
         Try
-            Dim myworkbook As New DevExpress.Spreadsheet.Workbook
+            Using myworkbook As New DevExpress.Spreadsheet.Workbook
             Dim i As Integer
 
             Dim opd As New OpenFileDialog
@@ -212,12 +212,13 @@ Public Class UCSecurityMarginCatList
                     End If
 
                     'Validate Limit
-                    If Not IsNumeric(myworkbook.Worksheets.ActiveWorksheet.Columns.Item("E").Item(j).DisplayText) Then
+                    Dim limit As Integer
+                    If Not Integer.TryParse(myworkbook.Worksheets.ActiveWorksheet.Columns.Item("E").Item(j).DisplayText, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, limit) Then
                         DevExpress.XtraEditors.XtraMessageBox.Show("Please make sure Limit (row :" & (j + 1).ToString & ") is in Number Format")
                         Exit Sub
                     End If
 
-                    myDt.Rows.Add(j + 1, CDate(myworkbook.Worksheets.ActiveWorksheet.Columns.Item("A").Item(j).DisplayText.Trim.ToString), myworkbook.Worksheets.ActiveWorksheet.Columns.Item("B").Item(j).DisplayText.Trim.ToString, myworkbook.Worksheets.ActiveWorksheet.Columns.Item("C").Item(j).DisplayText.Trim.ToString, myworkbook.Worksheets.ActiveWorksheet.Columns.Item("D").Item(j).DisplayText.Trim.ToString, myworkbook.Worksheets.ActiveWorksheet.Columns.Item("E").Item(j).DisplayText)
+                    myDt.Rows.Add(j + 1, CDate(myworkbook.Worksheets.ActiveWorksheet.Columns.Item("A").Item(j).DisplayText.Trim.ToString), myworkbook.Worksheets.ActiveWorksheet.Columns.Item("B").Item(j).DisplayText.Trim.ToString, myworkbook.Worksheets.ActiveWorksheet.Columns.Item("C").Item(j).DisplayText.Trim.ToString, myworkbook.Worksheets.ActiveWorksheet.Columns.Item("D").Item(j).DisplayText.Trim.ToString, limit)
                 Next
 
                 ' Stock codes, then categories, then currencies are checked. Each check exits on
@@ -305,6 +306,7 @@ Public Class UCSecurityMarginCatList
                 FillGrid()
 
             End If
+            End Using
         Catch ex As Exception
             GC.Collect()
             GC.WaitForPendingFinalizers()
