@@ -314,8 +314,8 @@ Public Class UCSpIndexIntRate
             ' A cancelled dialog leaves FileName empty, so nothing is exported.
             If Not v_savefile.FileName = "" Then
                 gcSPRate.ExportToXls(v_savefile.FileName)
+                MessageBox.Show("Done!", "Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            MessageBox.Show("Done!", "Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 
         Catch ex As Exception
@@ -416,13 +416,13 @@ Public Class UCSpIndexIntRate
                     Else
                         ' The lookup returning "0" is treated as an unknown benchmark.
                         If FendarenServices.UtilityService.GetDesc("qIndexBenchmark", "BoAAAIndexCalsavo", "qIndexBenchmark", Trim(ExcelApp.Range("B" & CStr(iRow)).Value()), "") = "0" Then
-                            MessageBox.Show("Invalid Index Benchmark at Row " + iRow.ToString() + " - " + ExcelApp.Range("A" & CStr(iRow)).Value().ToString(), "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            MessageBox.Show("Invalid Index Benchmark at Row " + iRow.ToString() + " - " & ExcelApp.Range("B" & CStr(iRow)).Value(), "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             bGoUpdate = False
                             Exit For
                         End If
 
                         If Not IsDate(ExcelApp.Range("A" & CStr(iRow)).Value()) Then
-                            MessageBox.Show("Invalid Date at Row " + iRow.ToString() + " - " + ExcelApp.Range("B" & CStr(iRow)).Value().ToString(), "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            MessageBox.Show("Invalid Date at Row " + iRow.ToString() + " - " & ExcelApp.Range("A" & CStr(iRow)).Value(), "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             bGoUpdate = False
                             Exit For
                         End If
@@ -437,10 +437,9 @@ Public Class UCSpIndexIntRate
                 Next
 
                 If bGoUpdate = True Then
-                    ' This second pass stops at the first blank date rather than the first blank
-                    ' benchmark.
+                    ' This second pass stops at the first blank benchmark, as the first pass does.
                     For iRow = 2 To iCountLine
-                        If ExcelApp.Range("A" & CStr(iRow)).Value() = Nothing Then
+                        If ExcelApp.Range("B" & CStr(iRow)).Value() = Nothing Then
                             Exit For
                         Else
                             drRate = dtRateGrid.NewRow()
@@ -460,6 +459,7 @@ Public Class UCSpIndexIntRate
 
                 ExcelApp.Workbooks.Close()
                 ExcelApp.Quit()
+                ExcelApp = Nothing
 
                 ' Collect and wait for finalizers so unreferenced COM wrappers for Excel objects
                 ' are released before the process is ended.
@@ -476,7 +476,7 @@ Public Class UCSpIndexIntRate
             End If
 
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then
+            If ExcelApp IsNot Nothing Then
                 Dim OBJ As System.IntPtr = IntPtr.Zero
                 OBJ = New IntPtr(ExcelApp.Parent.Hwnd)
 
@@ -490,6 +490,8 @@ Public Class UCSpIndexIntRate
                 Call GetWindowThreadProcessId(OBJ, iProcessID)
 
                 System.Diagnostics.Process.GetProcessById(iProcessID).Kill()
+            End If
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then
                 Throw
             End If
         End Try
@@ -548,7 +550,7 @@ Public Class UCSpIndexIntRate
             Dim ofd1 = New SaveFileDialog()
             ofd1.Filter = "Excel SpreadSheet (*.xlsx)|*.xlsx"
             ofd1.ShowDialog()
-            ' The template is saved, and Excel closed, only when a file name was chosen.
+            ' The template is saved only when a file name was chosen; Excel is closed either way.
             If Not ofd1.FileName = "" Then
                 vBook.SaveAs(ofd1.FileName)
                 vExcel.Quit()
@@ -556,6 +558,12 @@ Public Class UCSpIndexIntRate
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(vBook)
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(vExcel)
                 MsgBox("Upload file template created successfully.", vbInformation)
+            Else
+                vBook.Close(False)
+                vExcel.Quit()
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(vSheet)
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(vBook)
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(vExcel)
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
