@@ -254,7 +254,7 @@ Partial Public Class UcUTFEntry
         If sAccountcode <> "" And bCalc Then
             ' The flag text must be exactly "True". Any other value clears the EPF code.
             If FendarenServices.UtilityService.GetDesc("EPFFlag", "aaAAAFundSdfExt", "qFundCode", sAccountcode, "") = "True" Then
-                If cmbTrnCode.SelectedIndex = 0 Then
+                If cmbTrnCode.SelectedIndex = 1 Then
                     sTRNUp = "US"
                 End If
                 txtEPFTransactionCode.Text = FendarenServices.UtilityService.GetDesc("EPFTrnCode", "aaAAATransactionSdf", "qTrnCode", sTRNUp, "")
