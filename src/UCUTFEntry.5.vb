@@ -245,7 +245,7 @@ Partial Public Class UcUTFEntry
                     sOriAccCode = FendarenServices.UtilityService.GetDesc("FundPrefixMap", "aaAAAFundSdf", "qFundCode", sAccountcode, "")
                     ' The fund code is re-read from its lookup so the compliance check uses the
                     ' current fund.
-                    sFundCode = cmbFundCode.EditValue.ToString
+                    sFundCode = Convert.ToString(cmbFundCode.EditValue)
                     ComplianceCheck()
                     SetAgentCode()
                     SetBankAccNo()
