@@ -104,10 +104,12 @@ Public Class UCUserList
                             FendarenServices.SettingService.Update_UserPasswordHst(dtUserPasswordHst)
                             FendarenServices.SettingService.Update_User_UserRole(dt_User_UserRole)
                             FendarenServices.SettingService.Update_User(dt_User)
+                            txScope.Complete()
                         Catch ex As Exception
-                            ' A failing update is not rethrown. The scope is disposed and the grid
-                            ' is still reloaded below.
+                            ' A failing update is rethrown after the scope is disposed, so the grid
+                            ' is not reloaded below.
                             txScope.Dispose()
+                            Throw
                         End Try
                     End Using
                     ' The grid is reloaded only after a Yes answer.
@@ -129,6 +131,7 @@ Public Class UCUserList
                 Dim FormUserInfo As New FormUserInformation
                 FormUserInfo.Set_UserID(GridUC1._GridView.GetDataRow(GridUC1._GridView.FocusedRowHandle).Item("U_ID").ToString)
                 FormUserInfo.ShowDialog()
+                FormUserInfo.Dispose()
                 FillGrid()
             End If
         Catch objFaultExp As FaultException
@@ -150,6 +153,7 @@ Public Class UCUserList
         Try
             Dim FormUserInfo As New FormUserInformation
             FormUserInfo.ShowDialog()
+            FormUserInfo.Dispose()
             FillGrid()
         Catch objFaultExp As FaultException
             If ExceptionPolicy.HandleException(objFaultExp, "PresentationPolicy") Then Throw
