@@ -86,7 +86,9 @@ Public Class UC_SDF
         Try
             If MainTabControl.SelectedTabPage IsNot Nothing Then
                 ' Removes whichever page is currently selected.
-                Me.MainTabControl.TabPages.Remove(MainTabControl.SelectedTabPage)
+                Dim ClosedPage As XtraTabPage = MainTabControl.SelectedTabPage
+                Me.MainTabControl.TabPages.Remove(ClosedPage)
+                ClosedPage.Dispose()
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
