@@ -128,6 +128,9 @@ Public Class UcBRILEBEXCuFundPoolAssignList
 
     Private Sub GridUC1__DeleteRecord() Handles GridUC1._DeleteRecord
         Try
+            If Me.GridUC1._GridView.FocusedRowHandle < 0 Then
+                Exit Sub
+            End If
             If MessageBox.Show("Confirm Delete Pool ID?", MYLanguage.Hdr_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 Dim dtCustodian As New RS_AssetClassPricingService.DsProGenAc.aaAAAACFundSdfDataTable
                 Dim dtFund As FendarenServiceRef.RS_AssetClassPricingService.DsProGenAc.aaAAAACFundSdfDataTable = FendarenServices.AssetClassPricingService.GetUFundbyPoolID(CType(Me.GridUC1._GridView.GetFocusedRowCellValue("qPoolID"), String))
