@@ -131,7 +131,7 @@ Public Class UcBRILEBEXCuFundSdfList
 
     Private Sub GridUC1__DeleteRecord() Handles GridUC1._DeleteRecord
         Try
-            If System.Windows.Forms.MessageBox.Show("Confirm Delete Fund?", MYLanguage.Hdr_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+            If GridUC1._GridView.FocusedRowHandle >= 0 AndAlso System.Windows.Forms.MessageBox.Show("Confirm Delete Fund?", MYLanguage.Hdr_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                 Call FendarenServices.AssetClassPricingService.DeleteuFund(GridUC1._GridView.GetFocusedRowCellValue("uFundCode"))
                 MessageBox.Show(MYLanguage.Str_SuccessfullyDeleted, MYLanguage.Str_DeleteDone, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call FillGrid()
