@@ -125,8 +125,9 @@ Public Class UcEQTBrokerExchangeFee
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Try
-            Dim objFrm As New FormEQTBrokerExchangeFee
-            objFrm.ShowDialog()
+            Using objFrm As New FormEQTBrokerExchangeFee
+                objFrm.ShowDialog()
+            End Using
             ' The grid reloads whatever the dialog result, because the form may have saved
             ' changes.
             Call FillGrid()
@@ -162,11 +163,12 @@ Public Class UcEQTBrokerExchangeFee
             ' Negative handles are not data rows, for example when the grid is empty, so the edit
             ' form is not opened.
             If Me.GridViewData.FocusedRowHandle >= 0 Then
-                Dim objFrm As New FormEQTBrokerExchangeFee
+                Using objFrm As New FormEQTBrokerExchangeFee
                 objFrm.ChkAllBroker.Enabled = True
                 objFrm.SetCPCode(CStr(GridViewData.GetFocusedRowCellValue("qCPCode")))
                 objFrm.SetExchangeCode(CStr(GridViewData.GetFocusedRowCellValue("qExchgCode")))
                 objFrm.ShowDialog()
+                End Using
                 Call FillGrid()
             End If
         Catch ex As Exception
