@@ -133,7 +133,7 @@ Public Class UcEmailLog
                 Dim newListTo = row("EmailTo").ToString.Split(New String() {";"}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) s.Trim()).ToList()
                 Dim EmailTo As String = ""
 
-                For Each Cc As String In CStr(row("EmailCc")).Split(New String() {";"}, StringSplitOptions.RemoveEmptyEntries)
+                For Each Cc As String In row("EmailCc").ToString.Split(New String() {";"}, StringSplitOptions.RemoveEmptyEntries)
                     newListTo.Add(Cc.Trim() & "(Cc)")
                 Next
                 newListTo.Sort()
