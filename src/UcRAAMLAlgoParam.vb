@@ -54,6 +54,7 @@ Public Class UcRAAMLAlgoParam
 
                 Dim aForm As FormRAAMLAlgoParam
                 aForm = New FormRAAMLAlgoParam(qProductGroup, qBreachCode)
+                aForm.Dispose()
 
                 FillGrid()
             End If
