@@ -108,8 +108,9 @@ Public Class UcRAAMLTOMSUpload
     ''' </summary>
     Private Sub BtnMapTrnCode_Click(sender As Object, e As EventArgs) Handles BtnMapTrnCode.Click
         Try
-            Dim form As FormRAAMLTrnCodeMapping = New FormRAAMLTrnCodeMapping
-            form.ShowDialog()
+            Using form As FormRAAMLTrnCodeMapping = New FormRAAMLTrnCodeMapping
+                form.ShowDialog()
+            End Using
         Catch ex As Exception
             ' A True result asks for the exception to be rethrown.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -463,7 +464,7 @@ Public Class UcRAAMLTOMSUpload
             ' Codes in B to G are upper-cased and trailing spaces trimmed. Leading spaces stay.
             Dim strTranID As String = ObjSheet.Range("B" & CType(rowCount, String)).Value.ToString.ToUpper
             rowcol("tranid") = strTranID.TrimEnd
-            Dim strAccountCode As String = ObjSheet.Range("C" & CType(rowCount, String)).Value.ToString.ToUpper
+            Dim strAccountCode As String = Convert.ToString(ObjSheet.Range("C" & CType(rowCount, String)).Value).ToUpper
             rowcol("accountcode") = strAccountCode.TrimEnd
             ' A non-numeric risk rating becomes 0 instead of failing the row. CInt rounds half to
             ' even, so "2.5" gives 2 and "3.5" gives 4.
@@ -489,7 +490,7 @@ Public Class UcRAAMLTOMSUpload
             ' Each amount is rounded to two places, with halves away from zero: 1.125 becomes 1.13
             ' and -1.125 becomes -1.13.
             rowcol("units") = Math.Round(CDbl(strUnit), 2, MidpointRounding.AwayFromZero)
-            Dim strGrossValue As String = ObjSheet.Range("I" & CType(rowCount, String)).Value.ToString
+            Dim strGrossValue As String = Convert.ToString(ObjSheet.Range("I" & CType(rowCount, String)).Value)
             If Not IsNumeric(strGrossValue) Then
                 ShowWaitForm(False)
                 MessageBox.Show("Invalid Gross Value at Row " & rowCount.ToString & " - " & strGrossValue, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -497,7 +498,7 @@ Public Class UcRAAMLTOMSUpload
                 Exit Sub
             End If
             rowcol("grossvalue") = Math.Round(CDbl(strGrossValue), 2, MidpointRounding.AwayFromZero)
-            Dim strCost As String = ObjSheet.Range("J" & CType(rowCount, String)).Value.ToString
+            Dim strCost As String = Convert.ToString(ObjSheet.Range("J" & CType(rowCount, String)).Value)
             If Not IsNumeric(strCost) Then
                 ShowWaitForm(False)
                 MessageBox.Show("Invalid Cost at Row " & rowCount.ToString & " - " & strCost, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -513,7 +514,7 @@ Public Class UcRAAMLTOMSUpload
                 Exit Sub
             End If
             rowcol("netvalue") = Math.Round(CDbl(strNetValue), 2, MidpointRounding.AwayFromZero)
-            Dim dLPrice As String = ObjSheet.Range("L" & CType(rowCount, String)).Value.ToString
+            Dim dLPrice As String = Convert.ToString(ObjSheet.Range("L" & CType(rowCount, String)).Value)
             If Not IsNumeric(dLPrice) Then
                 ShowWaitForm(False)
                 MessageBox.Show("Invalid Losses/Profit at Row " & rowCount.ToString & " - " & dLPrice.ToString, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -523,7 +524,7 @@ Public Class UcRAAMLTOMSUpload
             rowcol("lossesprofit") = Math.Round(CDbl(dLPrice), 2, MidpointRounding.AwayFromZero)
 
             'PaymentType(M)
-            Dim strPayType As String = ObjSheet.Range("M" & CType(rowCount, String)).Value.ToString.TrimEnd
+            Dim strPayType As String = Convert.ToString(ObjSheet.Range("M" & CType(rowCount, String)).Value).TrimEnd
             rowcol("paymenttype") = strPayType
             ' Same rule as column D: anything non-numeric becomes 0.
             If Not IsNumeric(ObjSheet.Range("N" & CType(rowCount, String)).Value) Then
@@ -531,13 +532,13 @@ Public Class UcRAAMLTOMSUpload
             Else
                 rowcol("paymentregionriskflag") = CInt(ObjSheet.Range("N" & CType(rowCount, String)).Value.ToString)
             End If
-            Dim strPayCountry As String = ObjSheet.Range("O" & CType(rowCount, String)).Value.ToString.TrimEnd
+            Dim strPayCountry As String = Convert.ToString(ObjSheet.Range("O" & CType(rowCount, String)).Value).TrimEnd
             rowcol("paymentregioncountry") = strPayCountry
-            Dim strClientType As String = ObjSheet.Range("P" & CType(rowCount, String)).Value.ToString.TrimEnd
+            Dim strClientType As String = Convert.ToString(ObjSheet.Range("P" & CType(rowCount, String)).Value).TrimEnd
             rowcol("clienttype") = strClientType
-            Dim strProductType As String = ObjSheet.Range("Q" & CType(rowCount, String)).Value.ToString.TrimEnd
+            Dim strProductType As String = Convert.ToString(ObjSheet.Range("Q" & CType(rowCount, String)).Value).TrimEnd
             rowcol("producttype") = strProductType
-            Dim strClientName As String = ObjSheet.Range("R" & CType(rowCount, String)).Value.ToString.TrimEnd
+            Dim strClientName As String = Convert.ToString(ObjSheet.Range("R" & CType(rowCount, String)).Value).TrimEnd
             rowcol("clientname") = strClientName
 
             ' keyinby and keyindate come from the session, not the sheet. keyindate is the
