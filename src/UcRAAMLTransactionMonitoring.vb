@@ -106,7 +106,7 @@ Public Class UcRAAMLTransactionMonitoring
         Try
             DTAMLBreachAction.Clear()
             DTAMLBreachAction = FendarenServices.SDFComplianceService.GetAMLBreachActionByFundCodeNMaxResNumber("%%")
-            ' With no rows, the grid keeps whatever data source it had before.
+            ' With no rows, the grid is bound to the empty table.
             If DTAMLBreachAction.Rows.Count > 0 Then
 
                 ' The column must exist before ToTable so that the sorted copy carries it.
@@ -140,6 +140,8 @@ Public Class UcRAAMLTransactionMonitoring
 
                 gcAMLTrnMonitoring.DataSource = dtSort
                 GridView1.BestFitColumns()
+            Else
+                gcAMLTrnMonitoring.DataSource = DTAMLBreachAction
             End If
 
 
@@ -349,8 +351,9 @@ Public Class UcRAAMLTransactionMonitoring
         SaveFile.OverwritePrompt = True
         SaveFile.AddExtension = True
 
-        ' The button columns are hidden so the file holds only data columns. They are made visible
-        ' again right after the export.
+        ' The button columns are hidden so the file holds only data columns. They are restored to
+        ' their prior visibility right after the export.
+        Dim closeCaseVisible As Boolean = gcCloseCase.Visible
         gcCaseAction.Visible = False
         gcBreachTrn.Visible = False
         gcCloseCase.Visible = False
@@ -359,7 +362,7 @@ Public Class UcRAAMLTransactionMonitoring
 
         gcCaseAction.Visible = True
         gcBreachTrn.Visible = True
-        gcCloseCase.Visible = True
+        gcCloseCase.Visible = closeCaseVisible
     End Sub
 
 End Class
