@@ -68,7 +68,7 @@ Public Class UcRAClientStatusList
         Try
             ' A negative handle means no data row is focused, so nothing opens.
             If GridUC1._GridView.FocusedRowHandle >= 0 Then
-                Dim oForm As New FormRAClientStatus() With {
+                Using oForm As New FormRAClientStatus() With {
                     .IsEditMode = True
                 }
                 oForm.SetFundCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qFundCode")))
@@ -81,6 +81,7 @@ Public Class UcRAClientStatusList
                 If oForm.ShowDialog() = DialogResult.OK Then
                     FillGrid()
                 End If
+                End Using
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -96,7 +97,7 @@ Public Class UcRAClientStatusList
     Private Sub NewRecord() Handles GridUC1._NewRecord
         Try
 
-            Dim oForm As New FormRAClientStatus() With {
+            Using oForm As New FormRAClientStatus() With {
                 .IsEditMode = False
             }
 
@@ -105,6 +106,7 @@ Public Class UcRAClientStatusList
             If oForm.ShowDialog() = DialogResult.OK Then
                 FillGrid()
             End If
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
