@@ -171,6 +171,7 @@ Public Class UcRADALApproval
 
                             Catch ex As Exception
                                 scope.Dispose()
+                                Throw
                             End Try
                         End Using
 
