@@ -56,6 +56,8 @@ Public Class UcRAGAgentCommCatSDF
             ' HandleException returns True when the "PresentationPolicy" policy asks for the
             ' exception to be rethrown.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -114,6 +116,7 @@ Public Class UcRAGAgentCommCatSDF
         Try
             Dim vFrm As New FormRAGAgentCommCatSDF
             vFrm.ShowDialog()
+            vFrm.Dispose()
             ' The list is reloaded however the editor closed, so saved changes show up.
             LoadGrid()
         Catch ex As Exception
@@ -132,6 +135,7 @@ Public Class UcRAGAgentCommCatSDF
                 ' new one.
                 vFrm.setCode(vAgentComCat, vAgencyCode)
                 vFrm.ShowDialog()
+                vFrm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -147,6 +151,7 @@ Public Class UcRAGAgentCommCatSDF
                 Dim vAgencyCode As String = CType(Grid_View.GetDataRow(Grid_View.FocusedRowHandle)("qAgencyCode"), String)
                 vFrm.setCode(vAgentComCat, vAgencyCode)
                 vFrm.ShowDialog()
+                vFrm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
