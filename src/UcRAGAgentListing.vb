@@ -244,7 +244,7 @@ Public Partial Class UcRAGAgentListing
 
     Private Sub LoadTab(DT As DataTable)
         Try
-            If DT Is Nothing OrElse DT.Rows.Count = 0 Then
+            If DT Is Nothing OrElse DT.Rows.Count = 0 OrElse DTAgent Is Nothing OrElse DTAgent.Rows.Count = 0 Then
                 Exit Sub
             End If
 
@@ -287,12 +287,16 @@ Public Partial Class UcRAGAgentListing
 
             Select Case DT.TableName
                 Case "AgentTrailerHst"
+                    RemoveHandler view.RowClick, AddressOf GridViewAgentTrailerHst_RowClick
                     AddHandler view.RowClick, AddressOf GridViewAgentTrailerHst_RowClick
                 Case "AgentWrapFee"
+                    RemoveHandler view.RowClick, AddressOf GridViewAgentWrapFee_RowClick
                     AddHandler view.RowClick, AddressOf GridViewAgentWrapFee_RowClick
                 Case "AgentManagementFee"
+                    RemoveHandler view.RowClick, AddressOf GridViewAgentManagementFee_RowClick
                     AddHandler view.RowClick, AddressOf GridViewAgentManagementFee_RowClick
                 Case "AgentLodgement"
+                    RemoveHandler view.RowClick, AddressOf GridViewAgentLodgement_RowClick
                     AddHandler view.RowClick, AddressOf GridViewAgentLodgement_RowClick
             End Select
         Catch ex As Exception
@@ -327,7 +331,16 @@ Public Partial Class UcRAGAgentListing
                 Dim rowIndex As Integer = hitInfo.RowHandle
                 Dim qAgentCode As String = GridViewAgentSdf.GetRowCellValue(rowIndex, "qAgentCode").ToString()
                 Dim gridControlDict As Dictionary(Of String, GridControl) = GetGridControlsForAllTabs(qAgentCode)
-                ExportGridControlsToExcel(gridControlDict)
+                Try
+                    ExportGridControlsToExcel(gridControlDict)
+                Finally
+                    If gridControlDict IsNot Nothing Then
+                        For Each grid As GridControl In gridControlDict.Values
+                            Me.Controls.Remove(grid)
+                            grid.Dispose()
+                        Next
+                    End If
+                End Try
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -408,11 +421,14 @@ Public Partial Class UcRAGAgentListing
                 dataTables.Where(Function(kvp) kvp.Value IsNot Nothing AndAlso kvp.Value.Rows.Count > 0) _
                           .ToDictionary(Function(kvp) kvp.Key, Function(kvp) kvp.Value)
 
-            ' Only tables with rows reach here, so there is one sheet per non-empty table, named
-            ' by its key above.
+            ' Only tables with rows reach here, and the loop skips tables with no rows for this
+            ' agent, so there is one sheet per remaining table, named by its key above.
             Dim gridControls As New Dictionary(Of String, GridControl)
 
             For Each kvp As KeyValuePair(Of String, DataTable) In filteredDataTables
+                Dim agentView As New DataView(kvp.Value)
+                agentView.RowFilter = "qAgentCode = '" & qAgentCode.Replace("'", "''") & "'"
+                If agentView.Count = 0 Then Continue For
                 Dim tempGridControl As New GridControl()
                 Dim tempGridView As New GridView(tempGridControl)
 
@@ -424,10 +440,10 @@ Public Partial Class UcRAGAgentListing
 
                 tempGridControl.MainView = tempGridView
                 tempGridControl.ViewCollection.Add(tempGridView)
-                tempGridControl.DataSource = kvp.Value
+                tempGridControl.DataSource = agentView
                 tempGridView.PopulateColumns(kvp.Value)
                 tempGridControl.ForceInitialize()
-                HideAgentCodeFromView(tempGridView, kvp.Key)
+                HideAgentCodeFromView(tempGridView, kvp.Value.TableName)
                 gridControls.Add(kvp.Key, tempGridControl)
 
                 ' Warn if the grid view has no rows
@@ -457,6 +473,7 @@ Public Partial Class UcRAGAgentListing
 
             ' Create a new workbook
             Dim workbook As New DevExpress.Spreadsheet.Workbook()
+            Try
 
             ' Flag to track if the first sheet has been loaded
             Dim firstSheet As Boolean = True
@@ -484,12 +501,13 @@ Public Partial Class UcRAGAgentListing
                             firstSheet = False
                         Else
                             ' For subsequent sheets, load into a temporary workbook and copy to the main workbook
-                            Dim tempWorkbook As New DevExpress.Spreadsheet.Workbook()
+                            Using tempWorkbook As New DevExpress.Spreadsheet.Workbook()
                             tempWorkbook.LoadDocument(stream, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
                             ' Sheet names come from the dictionary keys, which are unique. Excel
                             ' limits a sheet name to 31 characters.
                             workbook.Worksheets.Add(sheetName)
                             workbook.Worksheets(sheetName).CopyFrom(tempWorkbook.Worksheets(0))
+                            End Using
                         End If
 
                         Dim sheet As DevExpress.Spreadsheet.Worksheet = workbook.Worksheets(sheetName)
@@ -501,7 +519,10 @@ Public Partial Class UcRAGAgentListing
 
             ' Save the workbook once after all sheets have been added
             workbook.SaveDocument(filePath, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
-            ShowWaitForm(False)
+            Finally
+                workbook.Dispose()
+                ShowWaitForm(False)
+            End Try
             MessageBox.Show("Export successful!", "Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
