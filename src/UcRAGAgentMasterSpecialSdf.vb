@@ -82,8 +82,8 @@ Public Class UcRAGAgentMasterSpecialSdf
             Select Case UCase(v_ObjCmb.Name)
                 Case "CMBBASEAGENT"
                     ' Base agents are limited to the selected agent comm category. An empty
-                    ' category matches all.
-                    ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, "qAgentComCategory LIKE '" & IIf(CmbAgentCommCat.EditValue = "", "%%", SqlLiteral(CmbAgentCommCat.EditValue)) & "'", Nothing, Nothing, Nothing, 0, 0)
+                    ' or "ALL" category matches all.
+                    ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, "qAgentComCategory LIKE '" & IIf(CmbAgentCommCat.EditValue = "" OrElse CmbAgentCommCat.EditValue = "ALL", "%%", SqlLiteral(CmbAgentCommCat.EditValue)) & "'", Nothing, Nothing, Nothing, 0, 0)
                 Case "CMBAGENTCOMMCAT"
                     Dim dtData As RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable = FendarenServices.UtilityService.GetLookUpData("qAgentComCategory|Description", "_AgentComCategorySdf", v_sKey, "", Nothing, Nothing)
 
@@ -204,6 +204,7 @@ Public Class UcRAGAgentMasterSpecialSdf
         Try
             Dim frmBO As New FormRAGAgentMasterSpecialSdf
             frmBO.ShowDialog()
+            frmBO.Dispose()
             ' The grid reloads whatever the dialog result was.
             LoadGrid()
         Catch ex As System.Exception
@@ -220,6 +221,7 @@ Public Class UcRAGAgentMasterSpecialSdf
             ' These three fields form the key the form uses to load the pair.
             frmBO.setCode(sBaseAgent, sCommAssetClass, sComCat)
             frmBO.ShowDialog()
+            frmBO.Dispose()
             LoadGrid()
         Catch ex As System.Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -235,6 +237,7 @@ Public Class UcRAGAgentMasterSpecialSdf
                 Dim sComCat As String = Grid_View.GetFocusedRowCellValue("FundCommCat")
                 frmBO.setCode(sBaseAgent, sCommAssetClass, sComCat)
                 frmBO.ShowDialog()
+                frmBO.Dispose()
                 LoadGrid()
             End If
         Catch ex As System.Exception

@@ -80,8 +80,8 @@ Public Class UcRAGMasterAgentHst
                 Case "CMBAGENTCODE"
                     ' The agent list is limited to the chosen category. Quotes are doubled so a
                     ' category containing an apostrophe cannot break the filter string. A blank
-                    ' category becomes "%%" and lists agents of every category.
-                    ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, "qAgentComCategory LIKE '" & IIf(CmbAgentCommCat.EditValue = "", "%%", Replace(CStr(CmbAgentCommCat.EditValue), "'", "''")) & "'", Nothing, Nothing, Nothing, 0, 0)
+                    ' or "ALL" category becomes "%%" and lists agents of every category.
+                    ModClientUtility.QuickCMBLoad("AGENTSDF", v_ObjCmb, v_sKey, "qAgentComCategory LIKE '" & IIf(CmbAgentCommCat.EditValue = "" OrElse CmbAgentCommCat.EditValue = "ALL", "%%", Replace(CStr(CmbAgentCommCat.EditValue), "'", "''")) & "'", Nothing, Nothing, Nothing, 0, 0)
                 Case "CMBCLOSEDATE"
 
                     Dim dtCloseDateHst As New RS_SDFCP.DsProAgyBo.pvAgencyClosingDateHstSortDescDataTable
