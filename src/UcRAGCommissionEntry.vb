@@ -12,6 +12,7 @@ Public Class UcRAGCommissionEntry
     ''' data, and GetChanges returns Nothing, so Save reports no changes.
     ''' </summary>
     Private _agentMiscCommTrn As New DataTable
+    Private _deleteButton As RepositoryItemButtonEdit
     Private Const MiscCommSourceAttributeCode = "MiscCommSource"
     ''' <summary>
     ''' The filter is captured when Search is clicked. Refresh and the reloads after Save and Delete
@@ -53,9 +54,11 @@ Public Class UcRAGCommissionEntry
 
                 firstColumn.Visible = False
 
-                AgentMiscCommTrnGridControl.ExportToXlsx(saveFileDialog.FileName)
-
-                firstColumn.Visible = isVisible
+                Try
+                    AgentMiscCommTrnGridControl.ExportToXlsx(saveFileDialog.FileName)
+                Finally
+                    firstColumn.Visible = isVisible
+                End Try
 
                 MessageBox.Show("Data exported successfully.", "Export to Excel", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
@@ -210,6 +213,7 @@ Public Class UcRAGCommissionEntry
         SetUpqAgentCodeCombobox()
         SetUpCurrencyCombobox()
         AgentMiscCommTrnGridView.OptionsView.ShowGroupPanel = False
+        RemoveHandler AgentMiscCommTrnGridView.RowStyle, AddressOf AgentMiscCommTrnGridView_EditRowStyle
         AddHandler AgentMiscCommTrnGridView.RowStyle, AddressOf AgentMiscCommTrnGridView_EditRowStyle
     End Sub
 
@@ -219,12 +223,18 @@ Public Class UcRAGCommissionEntry
             AgentMiscCommTrnGridView.Columns("Delete").OptionsColumn.ShowCaption = False
         End If
 
+        If _deleteButton IsNot Nothing Then
+            RemoveHandler _deleteButton.ButtonClick, AddressOf DeleteButton_ButtonClick
+            AgentMiscCommTrnGridControl.RepositoryItems.Remove(_deleteButton)
+        End If
+
         Dim deleteButton As New RepositoryItemButtonEdit()
         deleteButton.Buttons(0).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete
         deleteButton.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         AddHandler deleteButton.ButtonClick, AddressOf DeleteButton_ButtonClick
         AgentMiscCommTrnGridView.Columns("Delete").ColumnEdit = deleteButton
         AgentMiscCommTrnGridControl.RepositoryItems.Add(deleteButton)
+        _deleteButton = deleteButton
 
 
     End Sub
@@ -303,7 +313,7 @@ Public Class UcRAGCommissionEntry
             If row IsNot Nothing AndAlso row.RowState = DataRowState.Modified Then
 
                 For Each column As DataColumn In row.Table.Columns
-                    If column.ColumnName <> "delete" AndAlso row.HasVersion(DataRowVersion.Original) AndAlso row.HasVersion(DataRowVersion.Current) Then
+                    If column.ColumnName <> "Delete" AndAlso row.HasVersion(DataRowVersion.Original) AndAlso row.HasVersion(DataRowVersion.Current) Then
                         If Not Object.Equals(row(column.ColumnName, DataRowVersion.Original), row(column.ColumnName, DataRowVersion.Current)) Then
 
                             e.Appearance.BackColor = Color.LightYellow
