@@ -96,6 +96,7 @@ Public Class UcRAGLodCovenant
         Try
             Dim Form As New FormRAGLodCovenantDetails
             Form.ShowDialog()
+            Form.Dispose()
             ' The grid reloads however the dialog was closed, so any save made in the form shows
             ' up.
             loadGrid()
@@ -116,6 +117,7 @@ Public Class UcRAGLodCovenant
                 Code = CType(Me.GridView1.GetDataRow(Me.GridView1.FocusedRowHandle)("CovenantCode"), String)
                 Form.setCode(Code)
                 Form.ShowDialog()
+                Form.Dispose()
                 loadGrid()
             End If
         Catch ex As Exception
@@ -136,6 +138,7 @@ Public Class UcRAGLodCovenant
                 Code = CType(Me.GridView1.GetDataRow(Me.GridView1.FocusedRowHandle)("CovenantCode"), String)
                 Form.setCode(Code)
                 Form.ShowDialog()
+                Form.Dispose()
                 loadGrid()
             End If
         Catch ex As Exception
