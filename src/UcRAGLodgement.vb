@@ -160,6 +160,7 @@ Public Class UcRAGLodgement
       gcClientName.Width = 150
       Cursor = Cursors.Default
     Catch ex As Exception
+      Cursor = Cursors.Default
       Dim blnReturn As Boolean = ExceptionPolicy.HandleException(ex, "PresentationPolicy")
       If blnReturn = True Then Throw
 
@@ -363,6 +364,8 @@ Public Class UcRAGLodgement
         XtraMessageBox.Show("Your data has been successfully re-matched (" & SuccessCount.ToString & " record(s) re-matched).")
 
         Call LoadGrid()
+      Else
+        vdt_DataView.DefaultView.RowFilter = ""
       End If
 
     Catch ex As Exception
