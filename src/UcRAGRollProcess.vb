@@ -45,6 +45,7 @@ Public Class UcRAGRollProcess
     ''' </summary>
     Private Sub EnableCtrl()
         cmbAgentCode.Enabled = True
+        dtpStartDate.Enabled = True
 
         Select Case CmbTranType.SelectedIndex
             Case 0 'Monthly
@@ -242,6 +243,13 @@ Public Class UcRAGRollProcess
                                                                         If(Not (cmbUTFStockCode.EditValue = "ALL" Or cmbUTFStockCode.EditValue = ""), cmbUTFStockCode.EditValue, "%%"),
                                                                         If(Not (cmbCommAssetClass.EditValue = "ALL" Or cmbCommAssetClass.EditValue = ""), cmbCommAssetClass.EditValue, "%%"))
 
+                    If sErr <> "" Then
+                        LblMsg.Text = ""
+                        ShowWaitForm(False)
+                        MsgBox(sErr, vbCritical, "Error")
+                        Exit Sub
+                    End If
+
                     LblMsg.Text = $"Rolling Done from {dtpStartDate.DateTime.ToString("dd-MMM-yyyy")}!"
                     sMsg = "Done!"
 
@@ -251,6 +259,13 @@ Public Class UcRAGRollProcess
                     SetWaitFormText("Recalculate Agent Base Commission", $"From {dtpStartDate.DateTime.ToString("dd-MMM-yyyy")} to {dtpEndDate.DateTime.ToString("dd-MMM-yyyy")}.")
 
                     FendarenServices.ProcessingService.AgencyRecalcAgentBaseComm(dtpStartDate.EditValue, dtpEndDate.EditValue, If(cmbFundCode.EditValue = "ALL", "%%", cmbFundCode.EditValue), If(cmbAgentCode.EditValue = "ALL", "%%", cmbAgentCode.EditValue), sErr)
+
+                    If sErr <> "" Then
+                        LblMsg.Text = ""
+                        ShowWaitForm(False)
+                        MsgBox(sErr, vbCritical, "Error")
+                        Exit Sub
+                    End If
 
                     LblMsg.Text = $"Rolling Done from {dtpStartDate.DateTime.ToString("dd-MMM-yyyy")} to {dtpEndDate.DateTime.ToString("dd-MMM-yyyy")}!"
                     sMsg = "Done!"
