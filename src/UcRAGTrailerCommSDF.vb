@@ -49,6 +49,7 @@ Public Class UcRAGTrailerCommSDF
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ' The error is raised again only when the policy asks for it, and the caller's own
             ' handler then applies the policy again.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -129,6 +130,7 @@ Public Class UcRAGTrailerCommSDF
         Try
             Dim _Form As FormRAGTrailerCommSDF = New FormRAGTrailerCommSDF
             _Form.ShowDialog()
+            _Form.Dispose()
             Me.LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -155,6 +157,7 @@ Public Class UcRAGTrailerCommSDF
                 ' for editing.
                 _Form.setCode(_strAgentComCat, _strRank, _dtEffectiveDate, _dtr)
                 _Form.ShowDialog()
+                _Form.Dispose()
                 ' The grid is reloaded after the dialog closes, whether it was saved or cancelled.
                 Me.LoadGrid()
             End If
@@ -181,6 +184,7 @@ Public Class UcRAGTrailerCommSDF
 
                 _Form.setCode(_strAgentComCat, _strRank, _dtEffectiveDate, _dtr)
                 _Form.ShowDialog()
+                _Form.Dispose()
                 Me.LoadGrid()
             End If
         Catch ex As Exception
