@@ -55,6 +55,8 @@ Public Class UcRAGUTFTrailerCommSdf
         Catch ex As Exception
             ' The exception is rethrown only when the policy asks for it.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -120,6 +122,7 @@ Public Class UcRAGUTFTrailerCommSdf
         Try
             Dim oForm As New FormRAGUTFTrailerCommSDF
             oForm.ShowDialog()
+            oForm.Dispose()
             ' The grid reloads however the dialog was closed, including on cancel.
             LoadGrid()
         Catch ex As Exception
@@ -129,6 +132,7 @@ Public Class UcRAGUTFTrailerCommSdf
 
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
+            If Grid_View.FocusedRowHandle < 0 Then Exit Sub
             Dim oForm As New FormRAGUTFTrailerCommSDF
 
             Dim strCode As String = Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qAgentComCategory")
@@ -136,6 +140,7 @@ Public Class UcRAGUTFTrailerCommSdf
             Dim strUTFCommCat As String = Grid_View.GetFocusedRowCellValue("qUTFComCategory")
             oForm.setCode(strCode, dtEffectiveDate, strUTFCommCat)
             oForm.ShowDialog()
+            oForm.Dispose()
             LoadGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -152,6 +157,7 @@ Public Class UcRAGUTFTrailerCommSdf
                 Dim strUTFCommCat As String = Grid_View.GetFocusedRowCellValue("qUTFComCategory")
                 oForm.setCode(strCode, dtEffectiveDate, strUTFCommCat)
                 oForm.ShowDialog()
+                oForm.Dispose()
                 LoadGrid()
             End If
 
