@@ -91,9 +91,9 @@ Public Class UcRAStockCreationApproval
                     _objGeneralSecurity(0).Inactive = 0
 
                     FendarenServiceRef.FendarenServices.SDFTranService.AddGeneralSecurity(_objGeneralSecurity)
-                End If
 
-                MessageBox.Show(MainMdl.MYLanguage.Str_StockCreationApproved, MainMdl.MYLanguage.Str_Save, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(MainMdl.MYLanguage.Str_StockCreationApproved, MainMdl.MYLanguage.Str_Save, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
 
                 ' Reload so the grid shows the saved change.
                 LoadStockList()
