@@ -214,6 +214,7 @@ Partial Public Class UcRBBondTransaction
                         If e.Value = dt(i)("qFundCode") Then
                             e.Valid = False
                             view.SetColumnError(vFCode, "Duplicate fund detected")
+                            Exit For
                         Else
                             view.ClearColumnErrors()
                         End If

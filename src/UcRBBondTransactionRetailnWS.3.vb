@@ -304,6 +304,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                         If e.Value = dtGridSource(iRowCount).Item("qFundCode") Then
                             e.Valid = False
                             View.SetColumnError(colFund, "Duplicate fund detected")
+                            Exit For
                         Else
                             View.ClearColumnErrors()
                         End If
