@@ -38,7 +38,7 @@ Partial Public Class UcRBBondTransaction
 
             Select Case CmbBndTranMode.SelectedIndex
                 Case 0, 2, 3
-                    If CmbBndTranMode.SelectedText.ToUpper <> "EDIT" Then
+                    If CmbBndTranMode.Text.ToUpper <> "EDIT" Then
                         DTgrid.DefaultView.RowFilter = "qFundCode <> ''"
                         dtBuySell = DTgrid.DefaultView.ToTable
                         sTrade = sTrade & "P"

@@ -245,7 +245,7 @@ Partial Public Class UcRBBondTransaction
                 dAccruedInt = (dUnit * calcAccInt.Value) / calcTtlFaceValue.Value
                 dMthValue = (dUnit * CDbl(txtCapitalValue.EditValue) / calcTtlFaceValue.Value)
 
-                If (CmbBndTranMode.SelectedText = "Sell") Then
+                If (CmbBndTranMode.Text = "Sell") Then
                     dProceed = dMthValue + dAccruedInt - dOtherFees
                 Else
                     dProceed = dMthValue + dAccruedInt + dOtherFees

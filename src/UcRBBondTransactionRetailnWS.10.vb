@@ -41,7 +41,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
             'Standardised Portion
             Select Case CmbBndTranMode.SelectedIndex
                 Case 0, 2, 3 'Buy,Amend,Delete
-                    If CmbBndTranMode.SelectedText.ToUpper <> "EDIT" Then
+                    If CmbBndTranMode.Text.ToUpper <> "EDIT" Then
                         DTgrid.DefaultView.RowFilter = "qFundCode <> ''"
                         DTFo = DTgrid.DefaultView.ToTable
                         ' P marks a parent deal that is allocated to many funds.

@@ -128,7 +128,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                 decMarketvalue = (decAllocatevalue * CDec(txtCapitalValue.EditValue) / calcTtlFaceValue.Value)
                 ' On a sell, other fees reduce proceeds; on a buy they add to them. The settled
                 ' value always adds them.
-                If CmbBndTranMode.SelectedText = "Sell" Then
+                If CmbBndTranMode.Text = "Sell" Then
                     decProceed = (decMarketvalue + decAccInt - decOtherFee)
                 Else
                     decProceed = (decMarketvalue + decAccInt + decOtherFee)
