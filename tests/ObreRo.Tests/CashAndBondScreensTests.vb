@@ -62,6 +62,34 @@ Public Class CashAndBondScreensTests
         IO.File.Delete(filled)
     End Sub
 
+    ' PORTFOLIO > Bond Batch Upload: an interest (BI) trade is imported with the sheet's accrued
+    ' interest, not its net proceeds.
+    <Fact>
+    Public Sub BondBatchUploadKeepsTheAccruedInterestOfAnInterestTrade()
+        Dim template As String = "/tmp/s5a-bondinterest-" & Guid.NewGuid().ToString("N") & ".xlsx"
+        SignIn()
+        Dim uc As New ObreRo.UCRPBondBatchUpload
+        Dim imported As DataTable = Nothing
+        OpenTab(uc, "Bond Transaction Upload", Sub()
+                                                   ChooseFile(template)
+                                                   Press(uc, "btnGenerateFile")
+                                                   Using book As New XLWorkbook(template)
+                                                       Dim sheet = book.Worksheet(1)
+                                                       sheet.Cell("A2").Value = "FUND01"
+                                                       sheet.Cell("B2").Value = "MGS2030"
+                                                       sheet.Cell("C2").Value = "BI"
+                                                       sheet.Cell("O2").Value = 15000
+                                                       sheet.Cell("P2").Value = 1250.5
+                                                       book.Save()
+                                                   End Using
+                                                   ChooseFile(template)
+                                                   Press(uc, "btnBatchUpload")
+                                                   imported = CType(Find(Of GridControl)(uc, "gcBatchBondUpload").DataSource, DataTable)
+                                               End Sub)
+        Assert.Equal({15000.0, 1250.5}, {CDbl(imported.Rows(0)("NetProceed")), CDbl(imported.Rows(0)("AccInt"))})
+        IO.File.Delete(template)
+    End Sub
+
     ' BOND / PRIVATE BANKING > Bond Confirmation Letter: the viewer shows the confirmation letter of the
     ' program's report folder for the company and the signed-in user; with the company's report folder
     ' lacking the layout, the screen says so and stays empty.
@@ -251,6 +279,30 @@ Public Class CashAndBondScreensTests
         Next
     End Sub
 
+    ' A trade whose account code (column C, not required) is left empty is still read and listed.
+    <Fact>
+    Public Sub AmlTomsUploadListsATradeWithoutAnAccountCode()
+        Dim template As String = "/tmp/s5a-toms-" & Guid.NewGuid().ToString("N") & ".xls"
+        Dim filled As String = template.Replace(".xls", "-filled.xls")
+        Dim tran As String = "S5AT" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        SignIn()
+        Dim uc As New ObreRo.UcRAAMLTOMSUpload
+        Dim listed As List(Of String) = Nothing
+        OpenTab(uc, "AML TOMS Upload", Sub()
+                                           ChooseFile(template)
+                                           Press(uc, "btnGenerateFile")
+                                           FillTomsSheet(template, filled, New Object() {"B", 2, tran & "-1"}, New Object() {"C", 2, ""}, New Object() {"D", 2, 3.0}, New Object() {"E", 2, "CL001"},
+                                                         New Object() {"F", 2, "1155"}, New Object() {"G", 2, "BUY"}, New Object() {"H", 2, 1000.0}, New Object() {"I", 2, 5000.0}, New Object() {"K", 2, 4990.0})
+                                           ChooseFile(filled)
+                                           Press(uc, "btnBatchUpload")
+                                           listed = ListedIn(Find(Of GridControl)(uc, "gcPlacement"), "tranid")
+                                       End Sub)
+        Assert.Equal({tran & "-1"}, listed)
+        For Each f In {template, filled}
+            IO.File.Delete(f)
+        Next
+    End Sub
+
     ' PORTFOLIO > Bond Early Redemption: a fund without holdings of the bond finds nothing; the
     ' holding found, ticked, with 200,000 redeemed at 98.5 gives a net proceed of 197,000.00 against a
     ' prorated cost of 198,000.00 (a loss of 1,000.00) and 800,000 left; answered Yes it is saved.
@@ -315,6 +367,7 @@ Public Class CashAndBondScreensTests
                                              Messages.Clear()
                                              Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
                                              Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFI").SetMyValue("MBB-MYR-01")
+                                             Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFIFor").SetMyValue("MBB-USD-02")
                                              Find(Of CalcEdit)(uc, "CalcAmount").EditValue = 10000D
                                              foreignAmount = CDec(Find(Of CalcEdit)(uc, "CalcAmountFor").EditValue)
                                              Find(Of RichTextBox)(uc, "rtbRemarks").Text = remark
@@ -436,6 +489,32 @@ Public Class CashAndBondScreensTests
         Assert.Equal({"FUND01 CUST01 FDP*MYR* 1000000 0.0365", "FUND02 CUST02 FDP*MYR* 250000 0.04"}, sent.Select(Function(r) String.Join(" ", r("fund"), r("fi"), r("stock"), CDec(r("amount")), CDec(r("rate")))).ToArray())
         IO.File.Delete(badFile)
         IO.File.Delete(goodFile)
+    End Sub
+
+    ' The same sheet, a placement maturing on the business date: answered No at the question that
+    ' asks about it, then uploaded on Yes, its rate is sent as a fraction once.
+    <Fact>
+    Public Sub PlacementBatchUploadAnsweredNoThenYesSendsTheRateOnce()
+        Dim file As String = "/tmp/s5a-placement-" & Guid.NewGuid().ToString("N") & ".xlsx"
+        Dim remark As String = "S5A placement retry " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        SignIn()
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        WritePlacementSheet(file, {New Object() {"FUND01", 3.65, bizDate.AddDays(-30), bizDate, "CUST01", "FDP", 1000000.0, "ACC-S5A-3", "MYR", remark}})
+        Dim uc As New ObreRo.UCRPPlacementBatchUpload
+        OpenTab(uc, "Placement Batch Process", Sub()
+                                                   Find(Of RadioGroup)(uc, "rgType").SelectedIndex = 0
+                                                   Find(Of RadioGroup)(uc, "rgOffice").SelectedIndex = 0
+                                                   Find(Of RadioGroup)(uc, "rgOmnibus").SelectedIndex = 1
+                                                   ChooseFile(file)
+                                                   Press(uc, "btnBatchUpload")
+                                                   Answers.Enqueue(DialogResult.No)
+                                                   Press(uc, "btnUpload")
+                                                   Answers.Enqueue(DialogResult.Yes)
+                                                   Press(uc, "btnUpload")
+                                               End Sub)
+        Dim sent = StoreRows("BONonOmnibus").Where(Function(r) Convert.ToString(r("remark")) = remark).ToArray()
+        Assert.Equal({0.0365D}, sent.Select(Function(r) CDec(r("rate"))).ToArray())
+        IO.File.Delete(file)
     End Sub
 
     ' CASH > Placement Entry > Edit: the placements of a day listed and the listing closed with its

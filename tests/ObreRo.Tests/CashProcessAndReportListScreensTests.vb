@@ -141,4 +141,34 @@ Public Class CashProcessAndReportListScreensTests
         Assert.Contains("System successfully processed XENOS Maturity 2 records", log)
     End Sub
 
+    ' A maturity sheet with a report date above its "Fund Code" header and its dates in date cells:
+    ' today's maturity is listed.
+    <Fact>
+    Public Sub NorrotorCashProcessListsATodaysMaturityGivenInDateCells()
+        SignIn()
+        Dim biz As Date = AppServer.Calendar.BizDate(0, 0)
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "s6f-xenos-" & Guid.NewGuid().ToString("N").Substring(0, 6)) & "/"
+        IO.Directory.CreateDirectory(folder)
+        WriteSheet(folder & "DEPOLOANQUERYDISPATCH-" & biz.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & ".xlsx", "null", "", 1, {
+            New Object() {biz},
+            New Object() {"Fund Code"},
+            New Object() {"FUND01", Nothing, "ACC1", Nothing, "S6F-CP-MBB", Nothing, "MYR", biz.AddDays(-30), biz.AddDays(-30), biz, 1000000, Nothing, 3.5, 2876.71, "first"}})
+        Dim setting = AppServer.Store.Table("_Setting").Select("S_Name = 'XenosCashMaturityPath'")(0)
+        Dim ucTemp As New ObreRo.UCRPCshNorrotorCashProcess
+        Dim matured As DataTable = Nothing
+        Try
+            OpenTab(ucTemp, "Norrotor Cash Process Screen", Sub()
+                                                                setting("S_Value") = folder
+                                                                Find(Of DevExpress.XtraEditors.CheckEdit)(ucTemp, "cePlacement").Checked = False
+                                                                Press(ucTemp, "btnImport")
+                                                                matured = CType(Find(Of DevExpress.XtraGrid.GridControl)(ucTemp, "gcXenosMaturity").DataSource, DataTable)
+                                                            End Sub)
+        Finally
+            setting("S_Value") = ""
+            IO.Directory.Delete(folder, True)
+        End Try
+        Assert.Equal({"FUND01|BNK01|1000000|" & biz.Date.ToString("yyyyMMdd")},
+                     matured.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r("qFundCode"), r("qCPCode"), r("UnitFaceValue"), CDate(r("MaturityDate")).ToString("yyyyMMdd"))).ToArray())
+    End Sub
+
 End Class

@@ -41,6 +41,24 @@ Public Class DerivativeDealScreensTests
         Assert.Null(afterCoupon)
     End Sub
 
+    ' PORTFOLIO > Derivative Event Management: an event button pressed before any Enquiry does nothing,
+    ' and Enquiry then lists the product's legs.
+    <Fact>
+    Public Sub DerivativeEventManagementListsAfterAnEventPressedBeforeEnquiry()
+        SignIn()
+        Dim uc As New ObreRo.UcRPDEVEventMngt
+        Dim listed As List(Of String) = Nothing
+        OpenTab(uc, "DEV Event Management", Sub()
+                                                Answers.Enqueue(DialogResult.Yes)
+                                                Press(uc, "btnExecuteCoupon")
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").EditValue = "DDSSP01"
+                                                Press(uc, "btnEnquiry")
+                                                listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt"), "qMasterID")
+                                            End Sub)
+        Assert.Contains("DDSM1", listed)
+        Assert.Contains("DDSM2", listed)
+    End Sub
+
     ' DERIVATIVE > Derivative Event View: the same screen opened to look only: Enquiry lists the
     ' events, and the panel of dates, fee and event buttons is hidden; the Stock look-up lists the
     ' master derivative holdings and a fund group narrows the list. The list's columns open at their
@@ -145,6 +163,32 @@ Public Class DerivativeDealScreensTests
         Assert.Empty(brokers.Select("qCPCode = 'BRK03'"))
         Assert.Equal("CTM Matched Trade Report", reportTitle)
         Assert.Empty(Messages)
+    End Sub
+
+    ' PORTFOLIO > Trade Matching: Import | Match on a broker already matched asks whether to match it
+    ' again; answering No cancels the import, and the unmatched trades of the day stay stored.
+    <Fact>
+    Public Sub TradeMatchingImportDeclinedForAMatchedBrokerKeepsTheUnmatchedTrades()
+        SignIn()
+        Dim uc As New ObreRo.UCRPTradeMatchingList
+        Dim trade As String = "CTMK" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("FoCTMPositionTrn", "qCTMID", trade, "Source", "INT", "MatchStatus", "P", "Cycle", 0, "TradeDate", New Date(2026, 12, 1), "BrokerBIC", "DDSSMYKL", "qFundCode", "FUND01", "qStockCode", "1155", "qTrnCode", "SP")
+        Try
+            OpenTab(uc, "Trade Matching", Sub()
+                                              Find(Of DevExpress.XtraEditors.DateEdit)(uc, "DtTradeDate").DateTime = New Date(2026, 12, 1)
+                                              Press(uc, "BtnRefresh")
+                                              Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "GridBroker").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                              Dim matched As Integer = Enumerable.Range(0, view.RowCount).First(Function(h) CStr(view.GetRowCellValue(h, "qCPCode")) = "DDSBRK3")
+                                              view.ClearSelection()
+                                              view.FocusedRowHandle = matched
+                                              view.SelectRow(matched)
+                                              Answers.Enqueue(DialogResult.No)
+                                              Press(uc, "BtnImport")
+                                          End Sub)
+            Assert.Single(AppServer.Store.Table("FoCTMPositionTrn").Select("qCTMID = '" & trade & "'"))
+        Finally
+            AppServer.Store.Delete("FoCTMPositionTrn", "qCTMID", trade)
+        End Try
     End Sub
 
     ' Fills a linked note as the user does: the underlying, the counterparty and the settlement

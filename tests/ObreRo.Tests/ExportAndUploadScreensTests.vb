@@ -21,7 +21,7 @@ Public Class ExportAndUploadScreensTests
             Sub()
                 ChooseFile(badFile)
                 Press(UCRSPSetting, "BtnUpload")
-                Assert.Contains("Invalid Index Benchmark at Row 3 - " & valueDate.AddDays(1).ToString(), Messages)
+                Assert.Contains("Invalid Index Benchmark at Row 3 - NOSUCH", Messages)
                 ChooseFile(goodFile)
                 Press(UCRSPSetting, "BtnUpload")
                 Assert.Contains("2 rate(s) uploaded.", Messages)

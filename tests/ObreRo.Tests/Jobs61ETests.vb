@@ -459,6 +459,26 @@ Public Class Jobs61ETests
         Assert.Equal("Tenaga general meetings", groupName)
     End Sub
 
+    ' PORTFOLIO > Investor Event: a row added to a new group with only its exercise date and name filled is
+    ' saved, numbered 0, its empty cells left empty.
+    <Fact>
+    Public Sub InvestorEventSavesARowAddedWithEmptyCells()
+        SignIn()
+        Dim uc As New UCRPInvEvent
+        OpenTab(uc, "Investor Event", Sub()
+                                          Find(Of LookUpEdit)(uc, "cmbEvtGrpID").EditValue = "EVG0T4"
+                                          Find(Of TextEdit)(uc, "txtEventGrpName").Text = "Sime Darby book closure"
+                                          Press(uc, "btnAdd")
+                                          Dim view = ViewOf(uc, "gcPrice")
+                                          view.SetRowCellValue(0, "DateEx", New Date(2026, 12, 21))
+                                          view.SetRowCellValue(0, "EventName", "Book closure")
+                                          Press(uc, "btnSave")
+                                      End Sub)
+        Dim saved = AppServer.Store.Table("BoAAAInvEventTrn").Select("qEventGroupID = 'EVG0T4'")
+        Assert.Equal({"1 record(s) saved."}, Messages.ToArray())
+        Assert.Equal({"0|Book closure|2026-12-21|True"}, saved.Select(Function(r) CStr(r("qEventMainID")) & "|" & CStr(r("EventName")) & "|" & CDate(r("DateEx")).ToString("yyyy-MM-dd") & "|" & IsDBNull(r("ExpiryDate")).ToString()).ToArray())
+    End Sub
+
     ' The GL code screen: the trade debtor code typed is checked against the codes of its map code (200), and
     ' the trade creditor list offers those of 300 (but 300400).
     <Fact>

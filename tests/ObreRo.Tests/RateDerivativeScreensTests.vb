@@ -50,6 +50,24 @@ Public Class RateDerivativeScreensTests
         Assert.Single(saved)
     End Sub
 
+    ' PORTFOLIO > Forward Rate Agreement: start month 3 for 6 months ends the period 9 months after the
+    ' deal date (a 3 x 9 agreement).
+    <Fact>
+    Public Sub FraDealEntryEndsThePeriodTheEndMonthAfterTheDealDate()
+        SignIn()
+        Dim uc As New UCRPFRADealEntry
+        Dim dealDate As Date, endPeriod As Date, endMonth As String = Nothing
+        OpenTab(uc, "FRA Deal Entry", Sub()
+                                          Find(Of TextEdit)(uc, "txtMonth").Text = "6"
+                                          Find(Of TextEdit)(uc, "txtStartMonth").Text = "3"
+                                          dealDate = CDate(Find(Of DateEdit)(uc, "dtpDealDate").EditValue)
+                                          endPeriod = CDate(Find(Of DateEdit)(uc, "dtpEndPeriod").EditValue)
+                                          endMonth = Find(Of TextEdit)(uc, "txtEndMonth").Text
+                                      End Sub)
+        Assert.Equal("9", endMonth)
+        Assert.Equal(FendarenServiceRef.FendarenServices.UtilityService.GetWorkDay(dealDate.AddMonths(9), 0).Date, endPeriod.Date)
+    End Sub
+
     ' PORTFOLIO > Interest Rate Swap Deal Entry: the grid has the allocation columns; the stock code
     ' is built from the currency, the counterparty's cash code and the tenor; a deal without its
     ' valuation code is refused as missing information, and with it the two funds' rows are saved.

@@ -315,6 +315,23 @@ Public Class ReportScreensTests
         Assert.Equal("admin|admin,newuser", tickedAgain)
     End Sub
 
+    ' REPORT > Report Wizard, user report: Design with no saved report chosen asks for a save first.
+    <Fact>
+    Public Sub ReportWizardDesignBeforeAnyReportIsChosenAsksToSaveFirst()
+        SignIn()
+        Dim FormUser As New ObreRo.FormRRURWizard
+        Dim shown As String() = Nothing
+        OpenDialog(FormUser, Sub()
+                                 Find(Of DevExpress.XtraEditors.RadioGroup)(FormUser, "RGRptType").EditValue = "UR"
+                                 Dim wizard = Find(Of DevExpress.XtraWizard.WizardControl)(FormUser, "WizUR")
+                                 AllControls(wizard).OfType(Of Button)().First(Function(b) b.Visible AndAlso b.Text = wizard.NextText).PerformClick()
+                                 Messages.Clear()
+                                 Press(Find(Of ObreRo.UCRRReportWiz)(FormUser, "UcrrReportWiz"), "btnDesign")
+                                 shown = Messages.ToArray()
+                             End Sub)
+        Assert.Equal({"Save Before Design"}, shown)
+    End Sub
+
     ' REPORT > Excel Report 2, Export Support 1: the server's job writes the fund's support data for
     ' the period as a workbook, which is saved where the user chooses; a fund the server does not
     ' know fails the job, and its reason is shown.

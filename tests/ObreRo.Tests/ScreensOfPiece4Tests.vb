@@ -584,6 +584,27 @@ Public Class ScreensOfPiece4Tests
         Assert.Single(AppServer.Store.Table("aaAAARateBenchmarkSdf").Select("qBenchmarkCode = 'LIB'").Where(Function(r) CDate(r("qDate")) = New Date(2026, 3, 2)))
     End Sub
 
+    ' The Delete key pressed in the date box is the date box's, and the curve keeps its rows.
+    <Fact>
+    Public Sub BenchmarkCurveKeepsItsRowsWhenDeleteIsPressedInTheDateBox()
+        SignIn()
+        Dim screen As New UCRPBenchmarkRateEntry
+        Dim rowsAfter As Integer = -1
+        OpenTab(screen, "Bench Mark Rate Processing", Sub()
+                                                          Dim grid As GridView = View(screen, "grdRate")
+                                                          Dim dateBox As DateEdit = Find(Of DateEdit)(screen, "dtpDate")
+                                                          dateBox.DateTime = New Date(2026, 3, 2)
+                                                          Find(Of RadioGroup)(screen, "RadioBenchMark").EditValue = "KLB"
+                                                          Press(screen, "btnSearch")
+                                                          grid.SelectRow(0)
+                                                          dateBox.Focus()
+                                                          Dim key As Message = Message.Create(dateBox.Handle, &H100, New IntPtr(CInt(Keys.Delete)), IntPtr.Zero)
+                                                          dateBox.PreProcessMessage(key)
+                                                          rowsAfter = grid.RowCount
+                                                      End Sub)
+        Assert.Equal(2, rowsAfter)
+    End Sub
+
     ' The settled rows are each fund's positions in the stock on the date, with the units it lends.
     <Fact>
     Public Sub EquityStockViewSumsTheFundsHoldingsAndOpenOrdersOfAStock()

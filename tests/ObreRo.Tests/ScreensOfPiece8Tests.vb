@@ -178,6 +178,33 @@ Public Class ScreensOfPiece8Tests
                                      End Sub)
     End Sub
 
+    ' All agents listed, the Export to Excel cell of one agent's row writes that agent's data only.
+    <Fact>
+    Public Sub AgentListingExportsTheDataOfTheAgentClicked()
+        SignIn()
+        Dim file As String = "/tmp/agent-listing-" & Guid.NewGuid().ToString("N") & ".xlsx"
+        Dim ucTemp As New UcRAGAgentListing
+        Tab(ucTemp, "Agent Listing", Sub()
+                                         CType(Find(Of Control)(ucTemp, "CmbAgentCode"), Object).EditValue = "%%"
+                                         Press(ucTemp, "BtnSearch")
+                                         Dim grid As GridControl = Find(Of GridControl)(ucTemp, "GCAgentListing")
+                                         Assert.Contains("AGT02", ListedIn(grid, "qAgentCode"))
+                                         Dim rows As DataGridView = grid.Controls.OfType(Of DataGridView)().First()
+                                         Dim column As Integer = rows.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso c.HeaderText = "Export to Excel").Index
+                                         Dim cell As System.Drawing.Rectangle = rows.GetCellDisplayRectangle(column, ListedIn(grid, "qAgentCode").IndexOf("AGT01"), False)
+                                         ChooseFile(file)
+                                         GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rows, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+                                         Application.DoEvents()
+                                     End Sub)
+        Dim written As List(Of String)
+        Using book As New ClosedXML.Excel.XLWorkbook(file)
+            written = book.Worksheet("AgentListing").CellsUsed().Select(Function(c) c.GetString()).ToList()
+        End Using
+        IO.File.Delete(file)
+        Assert.Contains("AGT01", written)
+        Assert.DoesNotContain("AGT02", written)
+    End Sub
+
     <Fact>
     Public Sub EmailLogLoadsTheLogOfTheDates()
         SignIn()
@@ -466,6 +493,28 @@ Public Class ScreensOfPiece8Tests
         Assert.Equal(New String() {"610000/001", "611000/000"}, saved)
     End Sub
 
+    ' The GL code focused is deleted with all its links (two asset types here) in the report group chosen.
+    <Fact>
+    Public Sub GLAssetFinGroupingDeletesTheLinksOfTheGLCodeFocused()
+        SignIn()
+        Dim group As String = "G" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim ucTemp As New UCRPGLAssetFinGrpTag
+        Tab(ucTemp, "GL Asset Fin. Grouping", Sub()
+                                                  Find(Of BaseEdit)(ucTemp, "cmbFinGrp3").EditValue = group
+                                                  Find(Of BaseEdit)(ucTemp, "cmbGLCode").EditValue = "6"
+                                                  Dim grid As GridControl = Find(Of GridControl)(ucTemp, "gcGLAssetFinGrp")
+                                                  Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                  view.SetRowCellValue(ListedIn(grid, "qGLCode").IndexOf("611000"), "000 - General", True)
+                                                  view.SetRowCellValue(ListedIn(grid, "qGLCode").IndexOf("611000"), "001 - Equity", True)
+                                                  Click(ucTemp, "btnSaveAssetFinGrp")
+                                                  view.FocusedRowHandle = ListedIn(grid, "qGLCode").IndexOf("611000")
+                                                  Answers.Enqueue(DialogResult.Yes)
+                                                  Click(ucTemp, "ToolStripButton4")
+                                              End Sub)
+        Assert.Contains(FendarenMultilingual.Class_EN_US.Str_SuccessfullyDeleted, Messages)
+        Assert.Empty(StoreRows("BoAAAGLAssetFinGrpSdf").Where(Function(r) Convert.ToString(r("qRptGrp3ID")) = group))
+    End Sub
+
     ' ---- Portfolio: general file uploader ----
 
     <Fact>
@@ -543,6 +592,29 @@ Public Class ScreensOfPiece8Tests
                                           Press(ucTemp, "btnGenerate")
                                           Assert.Contains("Generate Fund's Fees: No record found!", Messages)
                                       End Sub)
+    End Sub
+
+    ' In month-end mode, Export writes the month-end fees the screen lists.
+    <Fact>
+    Public Sub AccrualEngineExportsTheMonthEndFeesItLists()
+        SignIn()
+        Dim fund As String = "P8EOM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("pvBoAAAFeeAccrualEOMHstSelectByFundGrpNDate", "qFundGrpCode", "P8EOMGRP", "qFundCode", fund)
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "p8-accrual-" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim ucTemp As New UCRPAccrualEngine
+        Tab(ucTemp, "Accrual Engine", Sub()
+                                          Find(Of BaseEdit)(ucTemp, "cmbFundGrp").EditValue = "P8EOMGRP"
+                                          Press(ucTemp, "btnShow")
+                                          ChooseFile(path)
+                                          Press(ucTemp, "btnExport")
+                                      End Sub)
+        Dim sheet As NPOI.SS.UserModel.ISheet
+        Using file As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
+            sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(file).GetSheetAt(0)
+        End Using
+        IO.File.Delete(path)
+        Dim texts = Enumerable.Range(0, sheet.LastRowNum + 1).Where(Function(r) sheet.GetRow(r) IsNot Nothing).SelectMany(Function(r) sheet.GetRow(r).Cells).Where(Function(c) c.CellType = NPOI.SS.UserModel.CellType.String).Select(Function(c) c.StringCellValue)
+        Assert.Contains(fund, texts)
     End Sub
 
     ' ---- Portfolio: price download ----

@@ -354,6 +354,25 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal({"AGT01:0.7", "AGT02:0.3"}, stored.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qAgentCode")) & ":" & CDec(r("OverrideRate")).ToString("0.0###", Globalization.CultureInfo.InvariantCulture)).OrderBy(Function(c) c).ToArray())
     End Sub
 
+    ' With the agent comm category at its opening "ALL", a base agent typed is looked up among the
+    ' agents of every category.
+    <Fact>
+    Public Sub AgentPairSpecialLooksUpABaseAgentTypedAmongAllCategories()
+        SignIn()
+        Dim UCRMpairSpecial As New ObreRo.UcRAGAgentMasterSpecialSdf
+        Dim offered As DataTable = Nothing
+        OpenTab(UCRMpairSpecial, "Agent Pair Special",
+                Sub()
+                    Dim baseAgent As LookUpEdit = Find(Of LookUpEdit)(UCRMpairSpecial, "CmbBaseAgent")
+                    baseAgent.Focus()
+                    baseAgent.Text = "AGT0"
+                    Find(Of Control)(UCRMpairSpecial, "TxtSearch").Focus()
+                    Application.DoEvents()
+                    offered = CType(baseAgent.Properties.DataSource, DataTable)
+                End Sub)
+        Assert.Contains("AGT01", offered.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qAgentCode"))))
+    End Sub
+
     <Fact>
     Public Sub ModelPortfolioListsTheModelsAndOpensTheFundsOfTheOneDoubleClicked()
         SignIn()

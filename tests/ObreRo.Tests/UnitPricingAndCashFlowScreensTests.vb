@@ -151,6 +151,23 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Contains(Messages, Function(m) m.StartsWith(MainMdl.MYLanguage.Str_MsgTotal & "1"))
     End Sub
 
+    ' CASH > Settled Maturity Adjustment: a fund chosen in the box, its text no longer selected, still
+    ' narrows Download to that fund's maturities.
+    <Fact>
+    Public Sub SettledMaturityAdjustmentListsTheChosenFundsOnly()
+        SignIn()
+        Dim UC As New ObreRo.UCRCSettlementAdjForMaturity
+        Dim ofFund As DataTable = Nothing
+        OpenTab(UC, "Settled Maturity Adjustment", Sub()
+                                                       UC.dtTradeDate.DateTime = New Date(2026, 11, 30)
+                                                       UC.cmbFundCode.SetMyValue("FUND02")
+                                                       UC.cmbFundCode.DeselectAll()
+                                                       Press(UC, "btnLoadAll")
+                                                       ofFund = CType(UC.GridControl1.DataSource, DataTable).Copy()
+                                                   End Sub)
+        Assert.Equal({"S5DMAT02"}, ofFund.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qEventTrxID"))).ToArray())
+    End Sub
+
     ' CASH > Cash Flow Details (every company but "NM"): the funds of the global currency are listed
     ' with their cash available; an added cash amount recomputes it, and saved, is listed again.
     <Fact>
@@ -180,6 +197,37 @@ Public Class UnitPricingAndCashFlowScreensTests
         Assert.Equal(43500D, afterEdit)
         Assert.Equal(1000D, CDec(StoreRow("_FoCshBankDetail", "qFundCode = 'FUND04' AND qCurrencyCode = 'MYR'")("AdditionalCash")))
         Assert.Equal(43500D, CDec(reloaded.Select("qFundCode = 'FUND04'")(0)("CashAvailable")))
+    End Sub
+
+    ' CASH > Cash Flow Details, capital type 3, with saved details: the cash of a CreditLimit 0 fund
+    ' without saved details is swept out and given to the CreditLimit 1 fund, whose total follows.
+    <Fact>
+    Public Sub CashFlowDetailsSweepsTheCashOfAnUnsavedFundToTheReceivingFund()
+        SignIn()
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 4).ToUpperInvariant()
+        Dim giving As String = "SWG" & tag, taking As String = "SWT" & tag
+        Dim setting As DataRow = AppServer.Store.Table("_Setting").Select("S_Name = 'CapitalType'")(0)
+        Dim capitalType As Object = setting("S_Value")
+        Dim opened As DataTable = Nothing
+        setting("S_Value") = "3"
+        AppServer.Store.Insert("sp_GenRCBankDetail", "qFundCode", giving, "qCurrencyCode", "MYR", "CreditLimit", 0, "GLBankBalance", 5000, "InFlow", 0, "OutFlow", 0)
+        AppServer.Store.Insert("sp_GenRCBankDetail", "qFundCode", taking, "qCurrencyCode", "MYR", "CreditLimit", 1, "GLBankBalance", 1000, "InFlow", 0, "OutFlow", 0)
+        AppServer.Store.Insert("_FoCshBankDetail", "qFundCode", taking, "qCurrencyCode", "MYR", "AdditionalCash", 0, "CapitalInOut", 0, "ActualBankBalance", 0)
+        Try
+            Dim UC As New ObreRo.UCRCFundBankDetails
+            OpenTab(UC, "Cash Flow Details", Sub() opened = CType(UC.GCBank.DataSource, DataTable).Copy())
+        Finally
+            setting("S_Value") = capitalType
+            AppServer.Store.Delete("sp_GenRCBankDetail", "qFundCode", giving)
+            AppServer.Store.Delete("sp_GenRCBankDetail", "qFundCode", taking)
+            AppServer.Store.Delete("_FoCshBankDetail", "qFundCode", taking)
+        End Try
+        Assert.Equal(0D, CDec(opened.Select("qFundCode = '" & giving & "'")(0)("CashAvailable")))
+        ' its own 1,000 and the 5,000 swept in
+        Dim receiving As DataRow = opened.Select("qFundCode = '" & taking & "'")(0)
+        Assert.Equal(5000D, CDec(receiving("CapitalInOut")))
+        Assert.Equal(6000D, CDec(receiving("CashAvailable")))
+        Assert.Equal(6000D, CDec(receiving("CPTT")))
     End Sub
 
     ' CASH > Cash Flow Details (company "NM"): the funds are listed and a double-clicked fund shows
