@@ -395,8 +395,8 @@ Public Class UCRRExcelReport2
     Private Sub ExportSup3(ByVal v_dtValDate As Date, ByVal v_dtLstValDate As Date, ByVal v_sFundCode As String)
 
         Try
-            Dim dtValDate As Date
-            Dim dtLstValDate As Date
+            Dim dtValDate As String
+            Dim dtLstValDate As String
             Dim sFundCode As String
             Dim sCurrency As String
             Dim ExchgRate As Integer
@@ -410,8 +410,8 @@ Public Class UCRRExcelReport2
             Dim sSQLCmd7 As String
 
 
-            dtValDate = v_dtValDate
-            dtLstValDate = v_dtLstValDate
+            dtValDate = v_dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
+            dtLstValDate = v_dtLstValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
             sFundCode = v_sFundCode
             sCurrency = FendarenServices.UtilityService.GetFundCurrency(sFundCode)
             ExchgRate = FendarenServices.UtilityService.GetDesc("FXSource", "aaAAAFundSdf", "qFundCode", v_sFundCode, "")
@@ -426,7 +426,7 @@ Public Class UCRRExcelReport2
             "Mst.DRDiminution, Mst.CRGainsStock, Mst.CRGainsExchg, Mst.CRAccruedInt, Mst.CRAmortAccre, Mst.CRDiminution, " & _
             "Mst.UnrealisedGainsStock, Mst.UnrealisedGainsExchg, Mst.AccruedInterest, Mst.AmortAccreation, Mst.Diminution " & _
             "FROM BoAAAPositionMstHst as Mst LEFT OUTER JOIN aaAAASecuritySdf as Sec ON Mst.qStockCode = Sec.qStockCode " & _
-            "where (Mst.HistoryDate = '" & dtLstValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "') and Mst.qFundCode = '" & sFundCode & "' and RefMarketValueFC <> 0 " & _
+            "where (Mst.HistoryDate = '" & dtLstValDate & "') and Mst.qFundCode = '" & sFundCode & "' and RefMarketValueFC <> 0 " & _
             "order by HistoryDate"
 
             sSQLCmd1 = "SELECT    Mst.qMasterFlag, Mst.HistoryDate, Mst.qMasterID, Mst.qProductType, Mst.PurchaseDate, " & _
@@ -438,17 +438,17 @@ Public Class UCRRExcelReport2
             "Mst.DRDiminution, Mst.CRGainsStock, Mst.CRGainsExchg, Mst.CRAccruedInt, Mst.CRAmortAccre, Mst.CRDiminution, " & _
             "Mst.UnrealisedGainsStock, Mst.UnrealisedGainsExchg, Mst.AccruedInterest, Mst.AmortAccreation, Mst.Diminution " & _
             "FROM BoAAAPositionMstHst as Mst LEFT OUTER JOIN aaAAASecuritySdf as Sec ON Mst.qStockCode = Sec.qStockCode " & _
-            "where (Mst.HistoryDate = '" & dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "') and Mst.qFundCode = '" & sFundCode & "' and RefMarketValueFC <> 0 " & _
+            "where (Mst.HistoryDate = '" & dtValDate & "') and Mst.qFundCode = '" & sFundCode & "' and RefMarketValueFC <> 0 " & _
             "order by HistoryDate"
 
             sSQLCmd2 = "SELECT qSettleID, qSubSettleID, SettleDate, AccDate, RevDate, qEventTrxID, Remarks, qFundCode, " & _
             "qCurrencyCode, qCPCode, qPaymentModeID, SettleBankAcc, BankGL, SettleGL, FXGainsGL, FCSettGL, FCSettCostGL, " & _
             "BankedAmt, SettleAmt, FXGainsAmt, FCSettAmt, FCSettCostAmt FROM  BoAAASettlementTrn " & _
-            "where AccDate > '" & dtLstValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and accdate <=  '" & dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and qFundCode ='" & sFundCode & "' " & _
+            "where AccDate > '" & dtLstValDate & "' and accdate <=  '" & dtValDate & "' and qFundCode ='" & sFundCode & "' " & _
             "order by AccDate"
 
             sSQLCmd3 = "SELECT     GLKey, JournalID, GLCode, qFundCode, qCurrencyCode, AccDate, Description, Amount " & _
-            "FROM BoAAAManualJournalTrn where AccDate > '" & dtLstValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and accdate <=  '" & dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and qFundCode ='" & sFundCode & "' " & _
+            "FROM BoAAAManualJournalTrn where AccDate > '" & dtLstValDate & "' and accdate <=  '" & dtValDate & "' and qFundCode ='" & sFundCode & "' " & _
             "order by AccDate"
 
             sSQLCmd4 = "SELECT     Trn.qEventTrxID, Trn.qTrnCode, Trn.qProductType, Trn.Remarks, Sec.StockName, Trn.SettleID, Trn.qVoucherID, " & _
@@ -461,19 +461,19 @@ Public Class UCRRExcelReport2
             "Trn.AccAmortAccre, Trn.AccExpenses, Trn.AccFXGnL, Trn.TranSCControl, Trn.SCNetProceed, Trn.TranProceed, " & _
             "Trn.TranBuyCapital, Trn.TranIncome, Trn.TranGains, Trn.TranAmortAccre, Trn.TranExpenses, Trn.TranFXGnL " & _
             "FROM BoAAAPositionTrn  as Trn LEFT OUTER JOIN aaAAASecuritySdf as Sec ON Trn.qStockCode = Sec.qStockCode " & _
-            "where AccDate > '" & dtLstValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and accdate <=  '" & dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and qFundCode ='" & sFundCode & "' order by AccDate"
+            "where AccDate > '" & dtLstValDate & "' and accdate <=  '" & dtValDate & "' and qFundCode ='" & sFundCode & "' order by AccDate"
 
             sSQLCmd5 = "SELECT TB.TBDate, TB.GLCode, TB.qFundCode,  TB.qCurrencyCode, TB.ShortGL, TB.DebitAmt, TB.CreditAmt, " & _
             "round(((TB.DebitAmt + TB.CreditAmt)/ dbo.fn_Split(dbo.fn_GetAExchgRate(TB.TBdate,'" & sCurrency & "',qCurrencyCode,1,'O',3,'" & g_CurrentCompanyID & "'," & ExchgRate & "),',',1)),2) as TBValue, " & _
             "SDF.Description FROM BoAAADailyTrialBalanceMst as TB LEFT OUTER JOIN BoAAAGLChartSdf as SDF ON TB.ShortGL = SDF.qGLCode " & _
-             "Where qFundCode ='" & sFundCode & "' and TB.TBDate = '" & dtLstValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
+             "Where qFundCode ='" & sFundCode & "' and TB.TBDate = '" & dtLstValDate & "'"
 
             sSQLCmd6 = "SELECT TB.TBDate, TB.GLCode, TB.qFundCode,  TB.qCurrencyCode, TB.ShortGL, TB.DebitAmt, TB.CreditAmt, " & _
             "round(((TB.DebitAmt + TB.CreditAmt)/ dbo.fn_Split(dbo.fn_GetAExchgRate(TB.TBdate,'" & sCurrency & "',qCurrencyCode,1,'O',3,'" & g_CurrentCompanyID & "'," & ExchgRate & "),',',1)),2) as TBValue, " & _
             "SDF.Description FROM BoAAADailyTrialBalanceMst as TB LEFT OUTER JOIN BoAAAGLChartSdf as SDF ON TB.ShortGL = SDF.qGLCode  " & _
-             "Where qFundCode ='" & sFundCode & "' and TB.TBDate = '" & dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
+             "Where qFundCode ='" & sFundCode & "' and TB.TBDate = '" & dtValDate & "'"
 
-            sSQLCmd7 = "SELECT * FROM fn_RptCashFlow  ('" & g_CurrentCompanyID & "','" & dtLstValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "','" & dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "','" & sFundCode & "') " & _
+            sSQLCmd7 = "SELECT * FROM fn_RptCashFlow  ('" & g_CurrentCompanyID & "','" & dtLstValDate & "','" & dtValDate & "','" & sFundCode & "') " & _
             "order by Trndate, Grp"
 
             Dim objDS As New DataSet

@@ -264,7 +264,6 @@ Public Class UCRRReportPreview
                 Me.Cursor = Cursors.Default 'back to normal
             End If
 
-            ShowWaitForm(False)
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
