@@ -183,7 +183,7 @@ Partial Public Class UcRBBondTransaction
                 End If
             End If
 
-            Dim tempfrm As New FormBreachDetails
+            Using tempfrm As New FormBreachDetails
             Me.Cursor = Cursors.WaitCursor
             Dim dtGridParent As DataTable = New DataTable
             Dim DivVal As Integer
@@ -205,11 +205,13 @@ Partial Public Class UcRBBondTransaction
             tempfrm.SetDataTable(dtGridParent, "BND", cmbBndStock.Text.ToString, sTrnMode, "A", DivVal)
 
             tempfrm.ShowDialog()
-            Me.Cursor = Cursors.Default
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
