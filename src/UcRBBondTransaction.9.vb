@@ -34,8 +34,8 @@ Partial Public Class UcRBBondTransaction
 
         While iRow <= iTotalRows
             r_dAlUnit = oTable(iRow).Item("AllocateUnit")
-            oView.FocusedRowHandle = iRow
-            oView.SetRowCellValue(iRow, "AllocateUnit", r_dAlUnit)
+            oView.FocusedRowHandle = oView.GetRowHandle(iRow)
+            oView.SetRowCellValue(oView.GetRowHandle(iRow), "AllocateUnit", r_dAlUnit)
             iRow += 1
         End While
     End Sub
@@ -472,7 +472,7 @@ Partial Public Class UcRBBondTransaction
             dt = CType(gcBondPurchase.DataSource, DataTable)
             iRowCount = dt.Rows.Count - 1
             ' The trailing row with a blank fund code is removed so it does not print.
-            If dt(iRowCount)("qFundCode") = "" Then
+            If iRowCount >= 0 AndAlso dt(iRowCount)("qFundCode") = "" Then
                 dt(iRowCount).Delete()
             End If
 

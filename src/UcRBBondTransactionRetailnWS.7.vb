@@ -361,13 +361,13 @@ Partial Public Class UcRBBondTransactionRetailnWS
         Dim v_GridView As DevExpress.XtraGrid.Views.Grid.GridView
         If gcBondPurchase.DataSource Is Nothing Then Exit Sub
         v_GridView = gcBondPurchase.DefaultView
-        ' Values are read from a copy in the view's order, and row handle i is taken to be the
-        ' same row.
+        ' Values are read from a copy in the data view's order, and each is written back to the
+        ' grid row that shows that data row.
         Dim dt As DataTable = CType(gcBondPurchase.DataSource, DataTable).DefaultView.ToTable
         For i As Integer = 0 To dt.Rows.Count - 1
             Dim vAllocateUnit As Double = dt(i)("AllocateUnit")
-            v_GridView.FocusedRowHandle = i
-            v_GridView.SetRowCellValue(i, "AllocateUnit", vAllocateUnit)
+            v_GridView.FocusedRowHandle = v_GridView.GetRowHandle(i)
+            v_GridView.SetRowCellValue(v_GridView.GetRowHandle(i), "AllocateUnit", vAllocateUnit)
         Next
     End Sub
 #End Region
