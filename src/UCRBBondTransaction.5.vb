@@ -168,6 +168,7 @@ Partial Public Class UcRBBondTransaction
 
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -195,12 +196,14 @@ Partial Public Class UcRBBondTransaction
                 dAllc = Convert.ToDouble(calcTtlFaceValue.Value)
             End If
 
+            If dTotalTTLUnit <> 0 Then
             For i As Integer = 0 To grid.RowCount - 1
                 ' Each row gets its share of dAllc in proportion to its TTLUnit, before
                 ' GetRoundBond. Example: TTLUnit 600 and 400 with dAllc 500 gives 300 and 200.
                 dRounded = FendarenServices.RadarBondService.GetRoundBond(grid.GetRowCellValue(i, "TTLUnit") / dTotalTTLUnit * dAllc)
                 grid.SetRowCellValue(i, "AllocateUnit", dRounded)
             Next
+            End If
             ' Runs once, after every AllocateUnit cell is set, so it sees the final allocation.
             ForceCalc()
 

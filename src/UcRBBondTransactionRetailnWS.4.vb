@@ -54,13 +54,17 @@ Partial Public Class UcRBBondTransactionRetailnWS
             dtpValueDate.DateTime = CDate(DTgrid(0)("ValueDate"))
             dtpDealDate.DateTime = CDate(DTgrid(0)("TradeDate"))
             dtpAccDate.DateTime = dtpDealDate.DateTime
-            ' The service result is per 100 face. It is scaled by the face value in
-            ' calcTtlFaceValue and rounded to 2 places away from zero. For example, 1.25 on
+            Dim dOrderFace As Double = 0.0
+            For k As Integer = 0 To DTgrid.Rows.Count - 1
+                dOrderFace += Math.Abs(CDbl(DTgrid(k)("FaceValue")))
+            Next
+            ' The service result is per 100 face. It is scaled by the order's total face value
+            ' and rounded to 2 places away from zero. For example, 1.25 on
             ' 1,000,000 gives 12,500.00.
             calcAccInt.Value = CDec(Math.Round(FendarenServiceRef.FendarenServices.RadarBondService.GetBndAccrInterest(dtpValueDate.DateTime, dtpLCD.DateTime, _
                       dtpNCD.DateTime, CDbl(CalcCoupon.Value), CInt(txtFrequency.Text), CInt(txtExcelBasis.Text), _
                       0, 0, dtpMaturityDt.DateTime, ConvertStrToDate("1-Jan-1999"), dtIssueDate) * _
-                      CDbl(calcTtlFaceValue.Value) / 100, 2, MidpointRounding.AwayFromZero))
+                      dOrderFace / 100, 2, MidpointRounding.AwayFromZero))
             ' Amounts are stored as magnitudes. Buy or sell comes only from CmbBndTranMode, which
             ' was set from the first row's TranMode.
             For k As Integer = 0 To DTgrid.Rows.Count - 1
@@ -118,6 +122,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
             CType(gcBondPurchase.MainView, GridView).BestFitColumns()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -140,6 +145,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                 iValueUsed = CDbl(calcTtlFaceValue.Value)
             End If
 
+            If TotalUnit <> 0 Then
             For R As Integer = 0 To view.RowCount - 1
                 ' Each row gets its share of the capped face value in proportion to its TTLUnit,
                 ' then GetRoundBond rounds it. For example, units of 300 and 700 with a face of
@@ -147,6 +153,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                 dTmpdouble = FendarenServiceRef.FendarenServices.RadarBondService.GetRoundBond(view.GetRowCellValue(R, "TTLUnit") / TotalUnit * iValueUsed)
                 view.SetRowCellValue(R, "AllocateUnit", dTmpdouble)
             Next
+            End If
 
             ForceCalc()
         Catch ex As Exception
