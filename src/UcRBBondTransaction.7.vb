@@ -24,6 +24,7 @@ Partial Public Class UcRBBondTransaction
             ufrm.Initialized("A")
             ufrm.ShowDialog()
             DTgrid = ufrm.ReturnSelectedTran
+            ufrm.Dispose()
             If DTgrid Is Nothing Then
                 Cursor = Cursors.Default
                 Exit Sub

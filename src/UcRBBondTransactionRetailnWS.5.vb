@@ -118,6 +118,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
 
             breachDetails.SetDataTable(dtTrans, "BND", cmbBndStock.Text.ToString, sTrnMode, "A", iPos)
             breachDetails.ShowDialog()
+            breachDetails.Dispose()
 
             Cursor = Cursors.Default
 
@@ -167,6 +168,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
             frmUploadedTrans.ShowDialog()
 
             DTgrid = frmUploadedTrans.ReturnSelectedTran()
+            frmUploadedTrans.Dispose()
             If DTgrid Is Nothing Then GoTo ExitLine
             If DTgrid.Rows.Count = 0 Then GoTo ExitLine
             ' A selection without AccruedInt leaves the form as it was; ExitLine still restores
