@@ -210,7 +210,7 @@ Partial Public Class UcRBBondTransaction
             Dim sFundCode As String
             With gv
                 For i As Integer = 0 To .RowCount - 1
-                    sFundCode = CStr(.GetRowCellValue(i, "qFundCode"))
+                    sFundCode = Convert.ToString(.GetRowCellValue(i, "qFundCode"))
                     ' The loop stops at the first row without a fund code. Later rows are not
                     ' recalculated.
                     If sFundCode = "" Then Exit Sub

@@ -28,9 +28,10 @@ Partial Public Class UcRBBondTransactionRetailnWS
             ElseIf CmbBndTranMode.Text.ToUpper = "SELL" Then
                 TextWSProfit.EditValue = dblUnit * -1
             ElseIf CmbBndTranMode.Text.ToUpper = "EDIT" Then
-                ' The filter stays on DTgrid.DefaultView after this handler returns.
-                DTgrid.DefaultView.RowFilter = "qFundCode <> ''"
-                DTReport = DTgrid.DefaultView.ToTable
+                ' The filter is applied to a separate view, so DTgrid.DefaultView is left unfiltered.
+                Dim dvFund As New DataView(DTgrid)
+                dvFund.RowFilter = "qFundCode <> ''"
+                DTReport = dvFund.ToTable
                 If DTReport.Rows.Count > 0 And DTReport.Columns.Contains("qTrnCode") Then
                     ' In Edit mode the sign comes from the first row that has a fund code. A
                     ' qTrnCode ending in "S" counts as a sell and makes the profit negative.
@@ -66,7 +67,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                 ' Rows are processed in order and the loop stops at the first row with an empty
                 ' fund code. Rows after it are not touched.
                 For i = 0 To GridView1.RowCount - 1
-                    sFundCode = GridView1.GetRowCellValue(i, "qFundCode")
+                    sFundCode = Convert.ToString(GridView1.GetRowCellValue(i, "qFundCode"))
                     If sFundCode = "" Then
                         Exit Sub
                     End If
