@@ -58,9 +58,9 @@ Partial Public Class UcRBBondTransaction
         Try
             Dim Str As String
             If TxtTotalFaceValue.Text = "" Then Exit Sub
-            ' Any digit or comma anywhere passes, so the suffix check below only sees text with
-            ' neither, such as a lone "k".
-            If Regex.IsMatch(TxtTotalFaceValue.Text, "[0-9\,]") Then
+            ' A number of digits and commas with an optional decimal part and an optional suffix
+            ' passes, so the suffix check below only sees other text, such as a lone "k".
+            If Regex.IsMatch(TxtTotalFaceValue.Text, "^(?=.*[0-9])[0-9,]*\.?[0-9]*[kKmMbB]?$") Then
                 e.Cancel = False
             Else
                 ' The text is known to be non-empty here, so Length - 1 is a valid index.

@@ -271,9 +271,9 @@ Partial Public Class UcRBBondTransaction
 
     Private Function ConvertTXTtoDecimal(ByVal v_sText As String) As Double
         Dim dResult As Double
-        ' A one-character entry has nothing before its last character and yields 0. An empty
-        ' string would make Substring throw, so callers must exclude it.
-        If v_sText.Substring(0, v_sText.Length - 1) = "" Then
+        ' A one-character entry that is not a number has nothing before its last character and
+        ' yields 0. An empty string would make Substring throw, so callers must exclude it.
+        If v_sText.Substring(0, v_sText.Length - 1) = "" AndAlso Not IsNumeric(v_sText) Then
             dResult = 0
         ElseIf v_sText.Substring(v_sText.Length - 1) = "_" Then
             dResult = 0

@@ -145,8 +145,8 @@ Partial Public Class UcRBBondTransactionRetailnWS
     End Function
     Private Function ConvertTXTtoDecimal(ByVal v_sText As String) As Double
 
-        ' A one-character entry gives 0, and so does text ending in "_".
-        If v_sText.Substring(0, v_sText.Length - 1) = "" Then
+        ' A one-character entry that is not a number gives 0, and so does text ending in "_".
+        If v_sText.Substring(0, v_sText.Length - 1) = "" AndAlso Not IsNumeric(v_sText) Then
             Return 0
         ElseIf v_sText.Substring(v_sText.Length - 1) = "_" Then
             Return 0
@@ -343,7 +343,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
             i = v_dtGrid.Rows.Count - 1
 
             'for meomory protection - remove last blank row
-            If v_dtGrid(i).Item("qFundCode") = "" Then
+            If i >= 0 AndAlso v_dtGrid(i).Item("qFundCode") = "" Then
                 v_dtGrid(i).Delete()
             End If
 
@@ -431,9 +431,9 @@ Partial Public Class UcRBBondTransactionRetailnWS
             If TxtTotalFaceValue.Text = "" Then
                 Exit Sub
             End If
-            ' This passes any text that contains a digit or a comma anywhere, so the suffix test
-            ' below only applies to text with neither.
-            If System.Text.RegularExpressions.Regex.IsMatch(TxtTotalFaceValue.Text, "[0-9\,]") Then
+            ' This passes a number of digits and commas with an optional decimal part and an
+            ' optional suffix, so the suffix test below only applies to other text.
+            If System.Text.RegularExpressions.Regex.IsMatch(TxtTotalFaceValue.Text, "^(?=.*[0-9])[0-9,]*\.?[0-9]*[kKmMbB]?$") Then
                 e.Cancel = False
             ElseIf TxtTotalFaceValue.Text.Substring(TxtTotalFaceValue.Text.Length - 1) = "k" Or
                 TxtTotalFaceValue.Text.Substring(TxtTotalFaceValue.Text.Length - 1) = "K" Or
