@@ -280,6 +280,9 @@ Public Class UcRCBankBook
                     link.ExportToXls(saveFileDialog.FileName)
                     System.Windows.Forms.MessageBox.Show("Export Successful!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
+                link.Dispose()
+                printSystem.Dispose()
+                saveFileDialog.Dispose()
             End If
             
         Catch ex As Exception
@@ -474,7 +477,7 @@ Public Class UcRCBankBook
             End If
             Return ValidateControl
         Catch ex As Exception
-            If (ExceptionPolicy.HandleException(ex, "PresentaionPolicy")) Then
+            If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
                 Throw
             End If
         End Try
