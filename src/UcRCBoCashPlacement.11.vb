@@ -465,12 +465,15 @@ Partial Public Class UcRCBoCashPlacement
             ' are dropped.
             BalanceBank_Arr = BalanceBank.Split(delimiterChars, StringSplitOptions.RemoveEmptyEntries)
 
-            ' Runs once per table row, not once per fund, so a fund with several rows passes
-            ' through the bank loop that many times.
+            ' Runs once per fund; later rows of a fund already handled are skipped, so each fund
+            ' passes through the bank loop once.
+            Dim doneFunds As New System.Collections.Generic.List(Of String)
             For count As Integer = 0 To dt.Rows.Count - 1
                 Dim minCshLeft As Double = 0
                 Dim adjcshAvailable As Double = 0
                 Dim fundcode As String = dt(count).Item("qFundCode")
+                If doneFunds.Contains(fundcode) Then Continue For
+                doneFunds.Add(fundcode)
                 ' Running balances fall row by row when Totals are positive, so the minimum
                 ' CashLeft is what the fund has left after all of its placement rows.
                 minCshLeft = dt.Compute("MIN(CashLeft)", "qFundCode='" & fundcode & "'")
