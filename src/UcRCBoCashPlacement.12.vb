@@ -16,7 +16,7 @@ Partial Public Class UcRCBoCashPlacement
             dtGLT = FendarenServices.RadarCashService.GetGlobalLimit(FendarenServices.UtilityService.GetBoBizDate(0, 0))
             ' Denominator for every group's share: all existing holdings plus the selected
             ' placements on screen. An empty selection adds 0.
-            Dim dAmount As Double = dtGLT.Compute("SUM(TotalHoldingMVFC)", "") + IIf(IsDBNull(dt.Compute("SUM(Total)", "Selection=" & True & "")), 0.0, dt.Compute("SUM(Total)", "Selection=" & True & ""))
+            Dim dAmount As Double = IIf(IsDBNull(dtGLT.Compute("SUM(TotalHoldingMVFC)", "")), 0.0, dtGLT.Compute("SUM(TotalHoldingMVFC)", "")) + IIf(IsDBNull(dt.Compute("SUM(Total)", "Selection=" & True & "")), 0.0, dt.Compute("SUM(Total)", "Selection=" & True & ""))
             Dim dtLmt As New DataTable
             Dim ColKey As New DataColumn("qIssuerGrpCode", GetType(System.String))
             dtLmt.Columns.Add(ColKey)
