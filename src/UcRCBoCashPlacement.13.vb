@@ -61,7 +61,8 @@ Partial Public Class UcRCBoCashPlacement
                                             End If
                                             If (lsFundCode = True And lsSecCode = True) Then
                                                 If GridView1.GetRowCellValue(y, "qFundCode") = v_sFundCode _
-                                                    And CType(CType((GridView1.GetRowCellValue(y, "TempTranID")), String).ToString.Substring(CType((GridView1.GetRowCellValue(y, "TempTranID")), String).ToString.Length - 5), Integer) > CType(v_sTempTranID.Substring(v_sTempTranID.Length - 5), Integer) Then
+                                                    And CType((GridView1.GetRowCellValue(y, "TempTranID")), String).ToString <> "N/A" _
+                                                    AndAlso CType(CType((GridView1.GetRowCellValue(y, "TempTranID")), String).ToString.Substring(CType((GridView1.GetRowCellValue(y, "TempTranID")), String).ToString.Length - 5), Integer) > CType(v_sTempTranID.Substring(v_sTempTranID.Length - 5), Integer) Then
                                                     GridView1.SetRowCellValue(y, "Total", 0)
                                                     GridView1.SetRowCellValue(y, "Injection", 0)
                                                 End If
