@@ -289,6 +289,7 @@ Partial Public Class UcRCBoCashPlacement
                     dtView.SetRowCellValue(e.RowHandle, "TempTranID", sLimitID)
                 Else
                     RemoveRunTimeLimit(dtView.GetRowCellValue(e.RowHandle, "TempTranID").ToString)
+                    dtView.SetRowCellValue(e.RowHandle, "TempTranID", "N/A")
                 End If
                 '***************Limit Rule******************************************************************
                 Dim iLimitTenor As Integer = 0
