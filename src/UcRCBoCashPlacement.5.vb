@@ -196,7 +196,7 @@ Partial Public Class UcRCBoCashPlacement
                         ElseIf GridView1.GetRowCellValue(i, "qBankAccNo") = "" Then
                             MsgBox(strMsgKeyInBankAccDealer, , strMsgPlacementAborted)
                             Exit Sub
-                        ElseIf GridView1.GetRowCellValue(i, "Maturity") < GridView1.GetRowCellValue(i, "DatePlaced") Then
+                        ElseIf GridView1.GetRowCellValue(i, "Maturity") <= GridView1.GetRowCellValue(i, "DatePlaced") Then
                             MsgBox("Maturity Date must greater than Place Date.", , strMsgPlacementAborted)
                             Exit Sub
                         End If
@@ -231,8 +231,8 @@ Partial Public Class UcRCBoCashPlacement
                             ' example "FD*USD*CP1". It must already exist in aaAAASecuritySdf.
                             strStockCode = .GetRowCellValue(i, "CashType") + "*" + .GetRowCellValue(i, "SettCurrency") + "*" + strCP
                             ' This exit also drops rows already built for earlier selections,
-                            ' because UploadPlacement is never reached. Approval notifications for
-                            ' earlier breached rows have already gone out by then.
+                            ' because UploadPlacement is never reached. Approval notifications are
+                            ' sent only after every selected row has been built.
                             If FendarenServices.UtilityService.CheckRecExist("qStockCode", strStockCode, "aaAAASecuritySdf", "") Then
                                 Dim intSellFxSource As Integer = 0
                                 Dim strBreachID As String = "N/A"
@@ -357,9 +357,8 @@ Partial Public Class UcRCBoCashPlacement
 
                                         End If
 
-                                        ' Compliance is notified per breached row while rows are
-                                        ' still being built, before UploadPlacement runs.
-                                        SendBreachRequestNotification(strBreachID, "CSH", drPlacement.qFundCode, drPlacement.qStockCode)
+                                        ' Compliance is notified per breached row once all rows
+                                        ' are built, before UploadPlacement runs.
 
                                     Else
 
@@ -410,6 +409,9 @@ Partial Public Class UcRCBoCashPlacement
                 Next
 
                 ' This is reached only after every selected row was built without an early exit.
+                For Each drBreachAprTran In DTBreachAprTrn.Rows
+                    SendBreachRequestNotification(drBreachAprTran.qBreachID, "CSH", drBreachAprTran.qFundCode, drBreachAprTran.qStockCode)
+                Next
                 UploadPlacement()
             End If
         Catch ex As Exception
