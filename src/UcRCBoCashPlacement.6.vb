@@ -82,11 +82,11 @@ Partial Public Class UcRCBoCashPlacement
                     End If
                 Next
 
-                If bIsThereTrnToSettle = True Then
+                If TtlSettled > 0 Then
                     MsgBox(strMsgTotal & TtlSettled & strMsgSettledSuccessful)
                 End If
 
-                If bIsThereIntAdjTrn = True Then
+                If TtlIntAdj > 0 Then
                     MsgBox(strMsgTotal & TtlIntAdj & strMsgInterestAdjustSuccessful)
                 End If
 
