@@ -47,7 +47,7 @@ Partial Public Class UcRCBoCashPlacement
 
             If dt.Rows.Count > 0 Then
                 ' Clears values from an earlier run before the new rows are written.
-                ExcelSheet.Range("A10:R100").ClearContents()
+                ExcelSheet.Range("A10:S100").ClearContents()
 
                 ' Data starts at row 10 with one Excel row per DataTable row, in table order; the
                 ' third row lands in row 12.
