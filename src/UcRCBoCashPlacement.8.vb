@@ -26,6 +26,8 @@ Partial Public Class UcRCBoCashPlacement
     ''' </summary>
     Private Sub BtnBatchUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles btnBatchUpload.Click
+        Dim xlWorkSheet As Excel.Worksheet = Nothing
+        Dim xlWorkBook As Excel.Workbook = Nothing
         Try
             batchupload = True
             dtFormat()
@@ -38,8 +40,6 @@ Partial Public Class UcRCBoCashPlacement
                 strFilePath = fDialog.FileName
                 xlApp = New Excel.Application()
                 Dim xlHWND As IntPtr = IntPtr.Zero
-                Dim xlWorkSheet As Excel.Worksheet
-                Dim xlWorkBook As Excel.Workbook
                 Dim xlWorkSheetName As String = "CSH"
 
                 Dim iEx As Integer = 0
@@ -49,8 +49,8 @@ Partial Public Class UcRCBoCashPlacement
                 xlWorkBook = xlApp.Workbooks.Open(strFilePath)
 
                 ' The sheet name must match "CSH" exactly, compared case-sensitively.
-                For Each xlWorkSheet In xlWorkBook.Sheets
-                    If xlWorkSheet.Name = xlWorkSheetName Then
+                For Each xlSheet As Object In xlWorkBook.Sheets
+                    If xlSheet.Name = xlWorkSheetName Then
                         iEx = 1
                         Exit For
                     End If
@@ -317,8 +317,11 @@ NOTFOUND:
         Catch exp As Exception
             ' Workbooks.Close closes every workbook open in this Excel instance before it quits.
             ExceptionPolicy.HandleException(exp, "PresentationPolicy")
+            If dt IsNot Nothing Then dt.Rows.Clear()
             xlApp.Workbooks.Close()
             xlApp.Quit()
+            If xlWorkSheet IsNot Nothing Then releaseObject(xlWorkSheet)
+            If xlWorkBook IsNot Nothing Then releaseObject(xlWorkBook)
             releaseObject(xlApp)
         End Try
     End Sub
