@@ -75,9 +75,9 @@ Partial Public Class UcRCBoCashPlacement
                 ' Neutral colouring is left alone when Total is not positive or both limits are
                 ' zero. Because RuleMax is tested first, a Total above it is always red; with
                 ' RuleMax 100 and Threshold 80, a Total of 90 is yellow and 120 is red. With
-                ' RuleMax 0 and a non-zero threshold, every positive Total is red.
+                ' RuleMax 0 (no max set), only the threshold is checked.
                 If Total > 0 And (LimitRuleMax <> 0 Or LimitThreshold <> 0) Then
-                    If Total > LimitRuleMax Then
+                    If LimitRuleMax <> 0 And Total > LimitRuleMax Then
                         e.Appearance.BackColor = Color.OrangeRed
                         e.Appearance.ForeColor = Color.White
                     ElseIf Total > LimitThreshold Then
