@@ -125,6 +125,7 @@ Public Class UcRCCashPoolFund
 
             Else
                 MessageBox.Show("Wrong defined naming in Global Setting -> Cash, example CashPoolFund1", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DTFund = New sp_GenCashPoolFundComponentDataTable
             End If
 
             ' These columns are not returned by the service. They are added to each freshly
@@ -170,15 +171,16 @@ Public Class UcRCCashPoolFund
 
                 ' Keeps the grid's unit column at the same decimals as the unit total label.
                 gvUnit.DisplayFormat.FormatString = "N" & RndDecimal
-
-                lcCashAvailable.Text = Format(CSH, "N2").ToString
-                lcUnit.Text = Format(FLW, "N" & RndDecimal).ToString
-                lcAmount.Text = Format(AMT, "N2").ToString
             End If
+
+            lcCashAvailable.Text = Format(CSH, "N2").ToString
+            lcUnit.Text = Format(FLW, "N" & RndDecimal).ToString
+            lcAmount.Text = Format(AMT, "N2").ToString
 
             ShowWaitForm(False)
 
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -226,6 +228,7 @@ Public Class UcRCCashPoolFund
             End If
 
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -237,20 +240,27 @@ Public Class UcRCCashPoolFund
         ' With YesNo buttons, anything other than No can only be Yes.
         If MessageBox.Show(MYLanguage.Str_MsgRegenerateCashFlow, MYLanguage.Str_Confirmation, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.No Then
 
-            ShowWaitForm(True)
+            Try
+                ShowWaitForm(True)
 
-            'Regenerate Cash Flow
-            ProcessingService.SodGenTranCsh(0, "")
+                'Regenerate Cash Flow
+                ProcessingService.SodGenTranCsh(0, "")
 
-            runChangeRow = False
+                runChangeRow = False
 
-            LoadGrid(1)
+                LoadGrid(1)
 
-            runChangeRow = True
+                runChangeRow = True
 
-            ShowWaitForm(False)
+                ShowWaitForm(False)
 
-            MessageBox.Show("Cash Flow Regenerated", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Cash Flow Regenerated", MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Catch ex As Exception
+                ShowWaitForm(False)
+                If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                    Throw
+                End If
+            End Try
 
         End If
     End Sub
