@@ -268,7 +268,7 @@ Partial Public Class UcRCCashProposedDeal
             ' Total is the principal plus earned profit, and it must exist before InterestDue is
             ' worked out from it.
             dt(i)("Total") = Math.Round(GetRoundNum(dt(i)("UnitFaceValue") + dt(i)("LastProfit")), 2, MidpointRounding.AwayFromZero)
-            dt(i)("CashType") = dt(i)("qStockCode").ToString.Substring(0, 3)
+            dt(i)("CashType") = Microsoft.VisualBasic.Strings.Left(dt(i)("qStockCode").ToString, 3)
 
             ' The part of the stock code picked out by "*" and position 3 is used as the
             ' counterparty link for the institution lookup.
