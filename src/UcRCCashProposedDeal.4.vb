@@ -144,8 +144,8 @@ Partial Public Class UcRCCashProposedDeal
 
                 Dim dblInterestRate As Double = gv.GetRowCellValue(e.RowHandle, "Rate")
 
-                ' The divisor is read from the stock code held before it is replaced below, not
-                ' from the new security code.
+                ' The divisor is read from the stock code held before it is replaced below, and
+                ' is read again from the new security code once that code is written.
                 Dim dblDivisor As Integer = 0
                 If gv.GetRowCellValue(e.RowHandle, "qStockCode") = "" Then
                     dblDivisor = 365
@@ -160,6 +160,7 @@ Partial Public Class UcRCCashProposedDeal
                     ' and interest are computed there first and then overwritten by the next two
                     ' lines.
                     gv.SetRowCellValue(e.RowHandle, "qStockCode", strSecurityCode)
+                    dblDivisor = FendarenServices.UtilityService.GetDesc("Basis", "aaCshSecurityPdf", "qCshLink", strSecurityCode, "")
                     gv.SetRowCellValue(e.RowHandle, "MaturityDate", FendarenServices.UtilityService.GetWorkDayCash(gv.GetRowCellValue(e.RowHandle, "ValueDate"), gv.GetRowCellValue(e.RowHandle, "Tenure"), strSecurityCode))
                     gv.SetRowCellValue(e.RowHandle, "InterestDue", Math.Round(Math.Abs(CDec((gv.GetRowCellValue(e.RowHandle, "Total") * (dblInterestRate / 100)) * DateDiff("d", gv.GetRowCellValue(e.RowHandle, "ValueDate"), gv.GetRowCellValue(e.RowHandle, "MaturityDate")) / dblDivisor)), 2, MidpointRounding.AwayFromZero))
                 Else
