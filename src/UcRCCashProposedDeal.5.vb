@@ -383,6 +383,7 @@ Partial Public Class UcRCCashProposedDeal
 
             FrmT.Init()
             FrmT.ShowDialog()
+            FrmT.Dispose()
 
             ' If DTGrid is still empty when the dialog closes, the screen is reset and Edit stays
             ' enabled. Otherwise Edit is disabled.
