@@ -13,6 +13,8 @@ Partial Public Class UcRCCashProposedDeal
     ''' if any row fails a check, every row taken so far is discarded.
     ''' </summary>
     Private Sub btnBatchUpload_Click(sender As Object, e As EventArgs) Handles btnBatchUpload.Click
+        Dim xlBook1 As Excel.Workbook = Nothing
+        Dim xlSheet1 As Excel.Worksheet = Nothing
         Try
             ' Unbind the grid and empty dt so rows from an earlier upload never mix with this one.
             GridControl1.DataSource = Nothing
@@ -21,8 +23,6 @@ Partial Public Class UcRCCashProposedDeal
             Dim FName As String
             Dim lastRow As Integer
             Dim SheetName As String
-            Dim xlBook1 As Excel.Workbook
-            Dim xlSheet1 As Excel.Worksheet
             Dim cekRollover As Integer
             Dim cekAutoRollNextDate As Integer
             DataIsOK = True
@@ -213,9 +213,9 @@ Partial Public Class UcRCCashProposedDeal
                     Else
                         cekRollover = Trim(CType(xlSheet1.Range("M" & rowidx).Value, String).ToString)
                     End If
-                    ' A blank or non-integer P defaults to 1. This is not the same default as M,
+                    ' A blank P defaults to 1. This is not the same default as M,
                     ' which uses 0.
-                    If Integer.TryParse(CStr(xlSheet1.Range("P" & rowidx).Value), Nothing) Then
+                    If IsNumeric(xlSheet1.Range("P" & rowidx).Value) Then
                         cekAutoRollNextDate = Trim(CType(xlSheet1.Range("P" & rowidx).Value, String).ToString)
                     Else
                         cekAutoRollNextDate = 1
@@ -262,10 +262,17 @@ Partial Public Class UcRCCashProposedDeal
         Catch ex As Exception
             ' The policy decides whether the exception is rethrown once Excel has been shut down.
             Dim rethrow As Boolean = ExceptionPolicy.HandleException(ex, "PresentationPolicy")
+            If xlSheet1 IsNot Nothing Then releaseObject(xlSheet1)
+            If xlBook1 IsNot Nothing Then releaseObject(xlBook1)
             ' Close every workbook opened by this Excel instance before quitting it.
-            xlApp.Workbooks.Close()
-            xlApp.Quit()
-            releaseObject(xlApp)
+            If xlApp IsNot Nothing Then
+                Try
+                    xlApp.Workbooks.Close()
+                    xlApp.Quit()
+                    releaseObject(xlApp)
+                Catch
+                End Try
+            End If
             If rethrow Then
                 Throw
             End If
