@@ -328,8 +328,13 @@ Partial Public Class UcRCFoCashPlacementEdit
         If e.Column.FieldName = "qCPCode" Then
             View.SetRowCellValue(e.RowHandle, "qIssuerCode", FendarenServices.UtilityService.GetDesc("qIssuerCode", "aaCshCounterPartyPdf", "qCPCode", e.Value))
             View.SetRowCellValue(e.RowHandle, "qIssuerGrpCode", FendarenServices.UtilityService.GetDesc("qIssuerGrpCode", "aaAAAIssuerSdf", "qIssuerCode", View.GetRowCellValue(e.RowHandle, "qIssuerCode")))
-            ' The (0) index throws if the counterparty lookup returns no rows.
-            Dim qcshCP As String = FendarenServices.SDFCashService.GetCshCounterParty(View.GetRowCellValue(e.RowHandle, "qCPCode"))(0).CshCP
+            ' A counterparty with no record leaves the stock code as it is.
+            Dim cpRows = FendarenServices.SDFCashService.GetCshCounterParty(View.GetRowCellValue(e.RowHandle, "qCPCode"))
+            If cpRows Is Nothing OrElse cpRows.Count = 0 Then
+                MsgBox(strMsgSecurityCodeNotFound)
+                Exit Sub
+            End If
+            Dim qcshCP As String = cpRows(0).CshCP
             ' The security code is built as CashType*SettCurrency*CshCP. It must match an existing
             ' aaAAASecuritySdf row before it is written.
             Dim stockCode As String = View.GetRowCellValue(e.RowHandle, "qCshType") + "*" + View.GetRowCellValue(e.RowHandle, "SettCurrency") + "*" + qcshCP
@@ -346,7 +351,12 @@ Partial Public Class UcRCFoCashPlacementEdit
         ' A new cash type changes the first part of the security code, so the code is rebuilt just
         ' as for a counterparty change.
         If e.Column.FieldName = "qCshType" Then
-            Dim qcshCP As String = FendarenServices.SDFCashService.GetCshCounterParty(View.GetRowCellValue(e.RowHandle, "qCPCode"))(0).CshCP
+            Dim cpRows = FendarenServices.SDFCashService.GetCshCounterParty(View.GetRowCellValue(e.RowHandle, "qCPCode"))
+            If cpRows Is Nothing OrElse cpRows.Count = 0 Then
+                MsgBox(strMsgSecurityCodeNotFound)
+                Exit Sub
+            End If
+            Dim qcshCP As String = cpRows(0).CshCP
             Dim stockCode As String = View.GetRowCellValue(e.RowHandle, "qCshType") + "*" + View.GetRowCellValue(e.RowHandle, "SettCurrency") + "*" + qcshCP
 
             If FendarenServices.UtilityService.CheckRecExist("qStockCode", stockCode, "aaAAASecuritySdf", "") Then
@@ -357,9 +367,11 @@ Partial Public Class UcRCFoCashPlacementEdit
         End If
 
         If e.Column.FieldName = "qStockCode" Then
-            ' Only the maturity date is recomputed here. InterestDue is not recalculated for a new
-            ' basis.
+            ' The maturity date is recomputed here, and InterestDue is recalculated with the basis
+            ' of the new stock code.
             View.SetRowCellValue(e.RowHandle, "MaturityDate", DateAdd("d", View.GetRowCellValue(e.RowHandle, "Tenor"), View.GetRowCellValue(e.RowHandle, "TradeDate")))
+            Dim rate As String = View.GetRowCellValue(e.RowHandle, "RateStr")
+            View.SetRowCellValue(e.RowHandle, "InterestDue", Math.Round(View.GetRowCellValue(e.RowHandle, "Total") * CDec(rate / 100) * View.GetRowCellValue(e.RowHandle, "Tenor") / basis, 2))
         End If
 
     End Sub
