@@ -269,6 +269,9 @@ Partial Public Class UcRCFoCashPlacementEdit
                         End If
                     Next
                 End If
+            Else
+                System.Windows.Forms.MessageBox.Show("The placements could not be saved.", MYLanguage.Hdr_Error, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+                Exit Sub
             End If
 
             If DTTran.Rows.Count > 0 Then
