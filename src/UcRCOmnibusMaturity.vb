@@ -296,13 +296,12 @@ Public Class UcRCOmnibusMaturity
 
             Next
 
-            ' This flag holds the outcome of the last attempted placement only. The message
-            ' appears only if that last attempt succeeded.
-            If SettlementSuccessful Then
+            ' The message appears whenever at least one placement was settled.
+            If SettledRecord > 0 Then
                 MsgBox(strMsgTotal & SettledRecord & strMsgSettledSuccessful)
             End If
 
-            If AdjustSuccessful Then
+            If AdjustCount > 0 Then
                 MsgBox(strMsgTotal & AdjustCount & strMsgInterestAdjustSuccessful)
             End If
 
