@@ -116,7 +116,7 @@ Partial Public Class UCRCOmnibusPlacement
         For i As Integer = 0 To BreachDT.Rows.Count - 1
             For j As Integer = 0 To GridView2.RowCount - 1
                 ' Approved rows also carry their Notes into the grid.
-                If CStr(GridView2.GetRowCellValue(j, "qFundCode") + GridView2.GetRowCellValue(j, "Group")) = BreachDT(i).qEventTrxID And BreachDT(i).Approved Then
+                If CStr(GridView2.GetRowCellValue(j, "qFundCode") + GridView2.GetRowCellValue(j, "Group")) = BreachDT(i).qEventTrxID And BreachDT(i).Approved And BreachDT(i).Total > BreachDT(i).AvailableLimit And BreachDT(i).Updated Then
                     GridView2.SetRowCellValue(j, "Approved", True)
                     GridView2.SetRowCellValue(j, "Notes", BreachDT(i).Notes)
                 End If

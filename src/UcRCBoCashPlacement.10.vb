@@ -12,22 +12,22 @@ Partial Public Class UcRCBoCashPlacement
             grdCshTrn.DataSource = Nothing
             dt.Rows.Clear()
             Dim strSecDesc As String
-            If CmbFI.SelectedText.Length > 0 Then
-                strSecDesc = CmbFI.SelectedText
+            If Convert.ToString(CmbFI.EditValue).Length > 0 Then
+                strSecDesc = Convert.ToString(CmbFI.EditValue)
             Else
                 strSecDesc = Nothing
             End If
 
             Dim strFundCode As String
-            If cmbFundCode.SelectedText.Length > 0 Then
-                strFundCode = cmbFundCode.SelectedText
+            If Convert.ToString(cmbFundCode.EditValue).Length > 0 Then
+                strFundCode = Convert.ToString(cmbFundCode.EditValue)
             Else
                 strFundCode = Nothing
             End If
 
             Dim strTrustee As String
-            If cmbTrustee.SelectedText.Length > 0 Then
-                strTrustee = cmbTrustee.SelectedText
+            If Convert.ToString(cmbTrustee.EditValue).Length > 0 Then
+                strTrustee = Convert.ToString(cmbTrustee.EditValue)
             Else
                 strTrustee = Nothing
             End If

@@ -13,15 +13,15 @@ Partial Public Class UcRCFoCashPlacementEdit
         GridControl1.DataSource = Nothing
         dt.Rows.Clear()
 
-        If Me.CmbFI.SelectedText.Length > 0 Then
-            CPCode = Me.CmbFI.SelectedText
+        If Convert.ToString(Me.CmbFI.EditValue).Length > 0 Then
+            CPCode = Convert.ToString(Me.CmbFI.EditValue)
         Else
             CPCode = Nothing
         End If
 
 
-        If Me.cmbFundCode.SelectedText.Length > 0 Then
-            FundCode = Me.cmbFundCode.SelectedText
+        If Convert.ToString(Me.cmbFundCode.EditValue).Length > 0 Then
+            FundCode = Convert.ToString(Me.cmbFundCode.EditValue)
         Else
             FundCode = Nothing
         End If

@@ -42,7 +42,7 @@ Partial Public Class UcRCFoCashPlacementEdit
 
         For j As Integer = 0 To BreachDT.Rows.Count - 1
             For k As Integer = 0 To GridView1.RowCount - 1
-                If GridView1.GetRowCellValue(k, "qCshTrnID") = BreachDT(j).qEventTrxID And BreachDT(j).Approved = True Then
+                If GridView1.GetRowCellValue(k, "qCshTrnID") = BreachDT(j).qEventTrxID And BreachDT(j).Approved = True And BreachDT(j).Total > BreachDT(j).AvailableLimit And BreachDT(j).Updated = True Then
                     GridView1.SetRowCellValue(k, "Approved", True)
                     GridView1.SetRowCellValue(k, "Notes", BreachDT(j).Notes)
                     Continue For

@@ -170,8 +170,8 @@ Public Class UcRCOmnibusPlacementEdit
         gcDetail.DataSource = Nothing
         dt.Rows.Clear()
 
-        If CmbFI.SelectedText.Length > 0 Then
-            strCode = CmbFI.SelectedText
+        If Convert.ToString(CmbFI.EditValue).Length > 0 Then
+            strCode = Convert.ToString(CmbFI.EditValue)
         Else
             strCode = vbNullString
         End If
@@ -349,6 +349,7 @@ Public Class UcRCOmnibusPlacementEdit
         If e.Column.FieldName = "FaceValue" Then
             oldFace = CDbl(view.GetRowCellValue(e.RowHandle, "CashAvailable"))
             view.SetRowCellValue(e.RowHandle, "CashLeft", oldFace - e.Value)
+            view.GetDataRow(e.RowHandle).Item("Injection") = CDec(e.Value - oldFace)
         End If
 
         If e.Column.FieldName = "Selection" Then
@@ -823,7 +824,7 @@ Public Class UcRCOmnibusPlacementEdit
     Private Sub ManageApproved()
         For Each row As RS_RadarCash.DsProCshFo.BreachDTRow In BreachDT
             For Each cshRow As RS_CashService.DsProCshFo.FoCshPositionTrnRow In dt.Rows
-                If cshRow.qCshTrnID = row.qEventTrxID And row.Approved = True Then
+                If cshRow.qCshTrnID = row.qEventTrxID And row.Approved = True And row.Total > row.AvailableLimit And row.Updated = True Then
                     cshRow.Item("Approved") = True
                     cshRow.Item("Notes") = row.Notes
                 End If
