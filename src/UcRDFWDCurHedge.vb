@@ -329,10 +329,10 @@ Public Class UcRDFWDCurHedge
             Dim iCurHedgeRN As Integer = gvCurHedge.GetDataSourceRowIndex(e.RowHandle)
             If e.Column.FieldName = "TargetHedgeRatio" Then
                 ' Recomputes from cover minus market value times the target ratio, not from
-                ' HedgeNeeded. Example: cover 200,000, MVSC 1,000,000, target 0.5 gives -400,000,
-                ' so OrderAmt is 400,000. With Round to 1000, -400,500 floors to -401,000, giving
+                ' HedgeNeeded. Example: cover 200,000, MVSC 1,000,000, target 0.5 gives -300,000,
+                ' so OrderAmt is 300,000. With Round to 1000, -400,500 floors to -401,000, giving
                 ' 401,000.
-                DTCurHedge(iCurHedgeRN).Item("OrderAmt") = -RoundOrderAmt((DTCurHedge(iCurHedgeRN).Item("HedgeCover") - DTCurHedge(iCurHedgeRN).Item("MVSC")) * DTCurHedge(iCurHedgeRN).Item("TargetHedgeRatio"))
+                DTCurHedge(iCurHedgeRN).Item("OrderAmt") = -RoundOrderAmt(DTCurHedge(iCurHedgeRN).Item("HedgeCover") - (DTCurHedge(iCurHedgeRN).Item("MVSC") * DTCurHedge(iCurHedgeRN).Item("TargetHedgeRatio")))
             End If
             If e.Column.FieldName = "qCurrencyPair" Then
                 ' This is a substring test. Any pair text containing the fund currency counts as a
