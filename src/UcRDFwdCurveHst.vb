@@ -315,11 +315,12 @@ Public Class UcRDFwdCurveHst
     End Sub
     ''' <summary>
     ''' Copies every grid row, read as display text, into new rows of DTFwdCurveHst and sends them
-    ''' to the service. The rows are appended to whatever DTFwdCurveHst already holds, because
-    ''' Initialize does not replace that table.
+    ''' to the service. DTFwdCurveHst is emptied first, because Initialize does not replace that
+    ''' table.
     ''' </summary>
     Private Sub SaveExcel()
         Dim dtBlankExcel As New DataTable
+        DTFwdCurveHst.Clear()
         For i As Integer = 0 To GridView1.RowCount - 1
             Dim WrkRow = CType(DTFwdCurveHst.NewRow, RS_SDFDer.dsSDFDer.aaAAAFwdCurveHstRow)
 
@@ -521,6 +522,11 @@ Public Class UcRDFwdCurveHst
 
             Dim Actual_Day As Integer
             Dim Actual_Day1 As Integer
+            Try
+                If view.FocusedColumn Is colTenorItemID Then ConvertTXTtoDecimal(e.Value)
+            Catch ex As Exception
+                e.Valid = False
+            End Try
             ' A failure reading or converting a neighbour, as for the row above the first or below
             ' the last, is swallowed here. That bound is then not checked.
             Try
@@ -633,20 +639,21 @@ Public Class UcRDFwdCurveHst
                 If openFD.FileName <> "" Then
                     Dim v_sExcelFilePath = openFD.FileName
                     Dim r_bImport = False
-                    ' bExcel is set before the import so that later grid edits and Save work on
-                    ' the imported table instead of DTFwdCurveHst.
-                    bExcel = True
-                    SetExcelImportScreen()
-                    ' RunProcess shows its own validation errors and returns normally. The lines
-                    ' below therefore lock the selectors and enable Save whether or not rows were
-                    ' imported.
+                    ' RunProcess shows its own validation errors and returns normally, leaving
+                    ' r_bImport False when nothing was imported.
                     RunProcess(v_sExcelFilePath, r_bImport)
-                    dtValueDate.Enabled = False
-                    CmbCurrencyPair.Enabled = False
-                    CMBSource.Enabled = False
-                    GridBinding()
-                    GridView1.BestFitColumns()
-                    BtnSave.Enabled = True
+                    If r_bImport Then
+                        ' bExcel is set once rows are imported so that later grid edits and Save
+                        ' work on the imported table instead of DTFwdCurveHst.
+                        bExcel = True
+                        SetExcelImportScreen()
+                        dtValueDate.Enabled = False
+                        CmbCurrencyPair.Enabled = False
+                        CMBSource.Enabled = False
+                        GridBinding()
+                        GridView1.BestFitColumns()
+                        BtnSave.Enabled = True
+                    End If
 
                 End If
                 ' Quit alone can leave the Excel process running while COM references remain. The
@@ -805,6 +812,7 @@ Public Class UcRDFwdCurveHst
 
             'Import Data
             ImportProcess("EQT", v_ObjBook.Sheets(v_sSheetName), v_iRec)
+            r_bImport = True
 
             xlApp.DisplayAlerts = False
             xlApp.Workbooks.Close()
