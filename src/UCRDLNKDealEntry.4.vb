@@ -54,7 +54,7 @@ Partial Public Class UCRDLNKDealEntry
 
             ' DCI passes its base currency, alternate currency and pair. DLN passes the settlement
             ' currency and Nothing for the DCI-only fields.
-            If Not FendarenServices.UtilityService.AutoCreateSecurity(sStockCode, IIf(sDerType = "DCI", sDerType, "Linked Note") & " in " & cmbCP.Text, "Dual Currency Investment in " + cmbCP.Text, "LNK", "DEV", cmbCP.Text, IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue), sMMICode, "DEV", sDerType, iSecType, True, IIf(sDerType = "DCI", txtAltCurrency.Text, Nothing), IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue), iBoffSide, IIf(sDerType = "DCI", cmbCurrencyPair.Text, Nothing), 0, -1) Then
+            If Not FendarenServices.UtilityService.AutoCreateSecurity(sStockCode, IIf(sDerType = "DCI", sDerType, "Linked Note") & " in " & cmbCP.Text, IIf(sDerType = "DCI", "Dual Currency Investment", "Linked Note") & " in " & cmbCP.Text, "LNK", "DEV", cmbCP.Text, IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue), sMMICode, "DEV", sDerType, iSecType, True, IIf(sDerType = "DCI", txtAltCurrency.Text, Nothing), IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue), iBoffSide, IIf(sDerType = "DCI", cmbCurrencyPair.Text, Nothing), 0, -1) Then
                 MessageBox.Show(MYLanguage.Str_FailToCreateStockSecurity, MYLanguage.Hdr_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         End If

@@ -157,7 +157,7 @@ Partial Public Class UcRDLNKOrder
 
             ' DCI passes base currency, alternate currency and pair text. DLN passes the
             ' settlement currency and Nothing for the DCI-only values.
-            If Not FendarenServices.UtilityService.AutoCreateSecurity(sQStockCode, CStr(IIf(sDerType = "DCI", sDerType, "Linked Note") & " in " & cmbCP.Text), "Dual Currency Investment in " & cmbCP.Text, "LNK", "DEV", cmbCP.Text, CStr(IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue)), sIssuer, "DEV", sDerType, currfactor, True, CStr(IIf(sDerType = "DCI", txtAltCurrency.Text, Nothing)), CStr(IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue)), Secfactor, CStr(IIf(sDerType = "DCI", cmbCurrencyPair.Text, Nothing)), 0, -1) Then
+            If Not FendarenServices.UtilityService.AutoCreateSecurity(sQStockCode, CStr(IIf(sDerType = "DCI", sDerType, "Linked Note") & " in " & cmbCP.Text), CStr(IIf(sDerType = "DCI", "Dual Currency Investment", "Linked Note") & " in " & cmbCP.Text), "LNK", "DEV", cmbCP.Text, CStr(IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue)), sIssuer, "DEV", sDerType, currfactor, True, CStr(IIf(sDerType = "DCI", txtAltCurrency.Text, Nothing)), CStr(IIf(sDerType = "DCI", cmbBaseCurr.EditValue, cmbSettCurr.EditValue)), Secfactor, CStr(IIf(sDerType = "DCI", cmbCurrencyPair.Text, Nothing)), 0, -1) Then
                 ' A failed create is only reported. The caller gets no status, and the security
                 ' stays missing.
                 MessageBox.Show(MYLanguage.Str_FailToCreateStockSecurity, MYLanguage.Hdr_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
