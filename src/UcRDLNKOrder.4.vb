@@ -290,6 +290,7 @@ Partial Public Class UcRDLNKOrder
                                                                                                  cmbExcelBasis.SelectedIndex, "", sDerType, sTrnCode, calcLNPrice.Value) Then
 
                                 Dim strRepEmail As String = ""
+                                v_sEmailStatus = ""
                                 ' E-mail is sent only for rows with a representative.
                                 If .GetRowCellValue(i, gccRepresentative) <> "" Then
                                     SendEmail("OR", v_sLnkTrnID, strRepEmail, v_sEmailStatus)

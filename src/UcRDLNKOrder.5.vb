@@ -38,6 +38,7 @@ Partial Public Class UcRDLNKOrder
                     If FendarenServiceRef.FendarenServices.RadarDerivativeService.SaveLNKFoTrn(o.GetRowCellValue(i, gccLnkTrnID), txtLnkOrderID.Text, o.GetRowCellValue(i, gccFundCode), cmbBaseCurr.Text, txtAltCurrency.Text, txtStockCode.Text, dtpTradeDate.DateTime, dtDefaultDate, dtDefaultDate, dtDefaultDate, dtDefaultDate, CInt(txtTenor.Text), o.GetRowCellValue(i, gccOrderAmount), o.GetRowCellValue(i, gccOrderYield), calcWSYield.Value, calcSpotPrice.Value, calcStrikePrice.Value, 0, o.GetRowCellValue(i, gccWSProfit), 0, o.GetRowCellValue(i, gccRepresentative), cmbCP.Text, mmRemakrs.Text, cTransCode, iLastDonePrice / 100, "DF", o.GetRowCellValue(i, gccInstructionID), txtTreasuryDealer.Text, cmbCurrencyPair.EditValue, cmbSettCurr.EditValue, calcPriceMultiple.Value, cmbUnderlyingAsset.EditValue, 0, "", sDerType, sTrnCode, calcLNPrice.Value, 0, 0, 0, False, 0, 0, "") = True Then
                         ' An e-mail goes out only for rows with a representative. The upload
                         ' status is still written for the others.
+                        cEmailStatus = ""
                         If o.GetRowCellValue(i, gccRepresentative) <> "" Then
                             SendEmail("C", o.GetRowCellValue(i, gccLnkTrnID), cGrossUnit, cEmailStatus)
                         End If
