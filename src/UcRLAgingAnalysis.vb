@@ -208,10 +208,11 @@ Public Class UcRLAgingAnalysis
 
         Try
             Dim fileName As String
-            Dim SaveDialog As New SaveFileDialog
-            SaveDialog.Filter = "Excel file|*.xls"
-            SaveDialog.ShowDialog()
-            fileName = SaveDialog.FileName
+            Using SaveDialog As New SaveFileDialog
+                SaveDialog.Filter = "Excel file|*.xls"
+                SaveDialog.ShowDialog()
+                fileName = SaveDialog.FileName
+            End Using
 
             ' FileName stays empty when the dialog is cancelled, so nothing is written.
             If fileName <> "" Then
