@@ -125,7 +125,7 @@ Partial Class UcRLAppApproval
         Me.gccLoanDetail.OptionsColumn.AllowEdit = False
         Me.gccLoanDetail.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[True]
         Me.gccLoanDetail.OptionsColumn.ReadOnly = True
-        Me.gccLoanDetail.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "LoanDetail", "Total")})
+        Me.gccLoanDetail.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "LoanDetail", "Total")})
         Me.gccLoanDetail.Visible = True
         Me.gccLoanDetail.VisibleIndex = 0
         '
