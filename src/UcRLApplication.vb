@@ -31,9 +31,10 @@ Public Class UcRLApplication
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim Cv As New FormRLApplicationSdf
-            ' The grid refreshes after the dialog closes, whether or not anything was saved.
-            Cv.ShowDialog()
+            Using Cv As New FormRLApplicationSdf
+                ' The grid refreshes after the dialog closes, whether or not anything was saved.
+                Cv.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -51,10 +52,11 @@ Public Class UcRLApplication
         If GridUC1._GridView.FocusedRowHandle < 0 Then
             Exit Sub
         End If
-        Dim Cv As New FormRLApplicationSdf
-        Cv.SetLoanAccCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qLoanAccCode")))
-        Cv.Initialise()
-        Cv.ShowDialog()
+        Using Cv As New FormRLApplicationSdf
+            Cv.SetLoanAccCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qLoanAccCode")))
+            Cv.Initialise()
+            Cv.ShowDialog()
+        End Using
         FillGrid()
     End Sub
 
