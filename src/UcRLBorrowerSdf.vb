@@ -33,9 +33,10 @@ Public Class UcRLBorrowerSdf
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim Cv As New FormRLBorrowerSdf
-            ' The grid refreshes after the dialog closes, whether or not anything was saved.
-            Cv.ShowDialog()
+            Using Cv As New FormRLBorrowerSdf
+                ' The grid refreshes after the dialog closes, whether or not anything was saved.
+                Cv.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -53,10 +54,11 @@ Public Class UcRLBorrowerSdf
         If GridUC1._GridView.FocusedRowHandle < 0 Then
             Exit Sub
         End If
-        Dim Cv As New FormRLBorrowerSdf
-        Cv.SetBorrowerCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qBorrowerCode")))
-        Cv.Init()
-        Cv.ShowDialog()
+        Using Cv As New FormRLBorrowerSdf
+            Cv.SetBorrowerCode(CStr(GridUC1._GridView.GetFocusedRowCellValue("qBorrowerCode")))
+            Cv.Init()
+            Cv.ShowDialog()
+        End Using
         FillGrid()
     End Sub
 
