@@ -874,7 +874,7 @@ Partial Class UcRLLoanTransaction
         '
         Me.lblSettleDate.Appearance.ForeColor = System.Drawing.Color.Black
         Me.lblSettleDate.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.lblSettleDate.Location = New System.Drawing.Point(31, 57)
+        Me.lblSettleDate.Location = New System.Drawing.Point(31, 34)
         Me.lblSettleDate.Name = "lblSettleDate"
         Me.lblSettleDate.Size = New System.Drawing.Size(61, 13)
         Me.lblSettleDate.TabIndex = 197
@@ -884,7 +884,7 @@ Partial Class UcRLLoanTransaction
         '
         Me.lblAccDate.Appearance.ForeColor = System.Drawing.Color.Black
         Me.lblAccDate.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.lblAccDate.Location = New System.Drawing.Point(31, 34)
+        Me.lblAccDate.Location = New System.Drawing.Point(31, 57)
         Me.lblAccDate.Name = "lblAccDate"
         Me.lblAccDate.Size = New System.Drawing.Size(50, 13)
         Me.lblAccDate.TabIndex = 196
