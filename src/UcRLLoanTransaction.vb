@@ -206,6 +206,7 @@ Public Class UcRLLoanTransaction
         Dim dtHolding As New DataTable
         Dim dtResults As New DataTable
         dtHolding = frmLoanHolding.ReturnSelectedMethod(sParcelID, sMasterID, iType)
+        frmLoanHolding.Dispose()
         ' Nothing from the dialog resets the form. No rows leaves it unchanged.
         If dtHolding Is Nothing Then
             Initialise()
@@ -281,6 +282,7 @@ Public Class UcRLLoanTransaction
         Dim dtlist As New DataTable
         ' sTrnCode takes the selected entry's type, which HandleUIAppearance then applies.
         dtlist = frmTran.ReturnSelectedMethod(sParcelID, sEventID, iType, sTrnCode)
+        frmTran.Dispose()
         If dtlist Is Nothing Then
             Initialise()
             Exit Sub
@@ -495,6 +497,7 @@ Public Class UcRLLoanTransaction
                     ' drawdown.
                     Dim frmReversal As New FormRLTransactionList("R")
                     frmReversal.ShowDialog()
+                    frmReversal.Dispose()
                     sTrnCode = "LD"
                     Initialise()
             End Select
