@@ -186,6 +186,11 @@ Public Class UcRLProjectedSchedule
                     Next
                     chartProjSchedule.Titles(0).Text = cmbLoanAccCode.EditValue & " Projected Payment Schedule"
                 Else
+                    grpProjSchedule.Text = "Projected Schedule"
+                    chartProjSchedule.Series(0).Points.Clear()
+                    chartProjSchedule.Series(1).Points.Clear()
+                    chartProjSchedule.Series(2).Points.Clear()
+                    chartProjSchedule.Titles(0).Text = ""
                     MessageBox.Show("No data found!", "No Data", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
 
