@@ -37,8 +37,9 @@ Public Class UcRLSecAgentSdf
 
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim _frmBCDSdf As New FormRLSecAgentSdf
-            Call _frmBCDSdf.ShowDialog()
+            Using _frmBCDSdf As New FormRLSecAgentSdf
+                Call _frmBCDSdf.ShowDialog()
+            End Using
             ' The grid is reloaded however the dialog was closed.
             Call Me.FillGrid()
         Catch ex As Exception
@@ -54,10 +55,11 @@ Public Class UcRLSecAgentSdf
         ' A negative handle means no data row is focused, for example on an empty grid, so nothing
         ' is edited.
         If Me.GridUC1._GridView.FocusedRowHandle >= 0 Then
-            Dim frmBCDSdf As New FormRLSecAgentSdf
-            frmBCDSdf.SetSecAgentCode(CStr(Me.GridUC1._GridView.GetFocusedRowCellValue("qSecAgentCode")))
-            frmBCDSdf.Init()
-            frmBCDSdf.ShowDialog()
+            Using frmBCDSdf As New FormRLSecAgentSdf
+                frmBCDSdf.SetSecAgentCode(CStr(Me.GridUC1._GridView.GetFocusedRowCellValue("qSecAgentCode")))
+                frmBCDSdf.Init()
+                frmBCDSdf.ShowDialog()
+            End Using
             Call Me.FillGrid()
         End If
     End Sub
