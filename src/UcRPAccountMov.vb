@@ -245,7 +245,7 @@ Public Class UcRPAccountMov
                 DtrptGrp1 = FendarenServices.UtilityService.GetDynamicData("SELECT DISTINCT C.qRptGrp1ID,C.RptGrp1Desc
                 FROM BoAAADailyTrialBalanceMst as A Left Join BoAAAGLChartSdf as B on A.ShortGL=B.qGLCode
                 left join aaAAAFinGrouping1Sdf as C on B.qRptGrp1ID=C.qRptGrp1ID
-                WHERE A.TBDate>='" & dtpStartdate.EditValue & "' and A.TBDate<='" & dtpEndDate.EditValue & "' and A.qFundCode = '" & v_sFundCode & "' and " & _
+                WHERE A.TBDate>='" & dtpStartdate.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' and A.TBDate<='" & dtpEndDate.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' and A.qFundCode = '" & v_sFundCode & "' and " & _
                 "(C.qRptGrp1ID like '" & v_sqldbKey & "' OR C.RptGrp1Desc like '" & v_sqldbKey & "')")
                 CmbReportingGrp1.Properties.Columns.Clear()
                 CmbReportingGrp1.Properties.Columns.Add(New DevExpress.XtraEditors.Controls.LookUpColumnInfo("qRptGrp1ID", 100, MYLanguage.Col_ID))
