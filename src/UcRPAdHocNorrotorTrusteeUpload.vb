@@ -226,9 +226,10 @@ Public Class UcRPAdHocNorrotorTrusteeUpload
 
     Private Sub BtnMapFund_Click_1(sender As Object, e As EventArgs) Handles BtnMapFund.Click
         Try
-            Dim objFrmCTMMapFundList As New FormCTMMapFundList()
-            ' ShowDialog blocks this screen until the mapping list is closed.
-            objFrmCTMMapFundList.ShowDialog()
+            Using objFrmCTMMapFundList As New FormCTMMapFundList()
+                ' ShowDialog blocks this screen until the mapping list is closed.
+                objFrmCTMMapFundList.ShowDialog()
+            End Using
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then Throw
         End Try
