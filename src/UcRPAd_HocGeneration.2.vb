@@ -26,6 +26,7 @@ Partial Public Class UcRPAd_HocGeneration
 
             End If
         Catch ex As Exception
+            Me.btnGenerate.Enabled = True
 
 
             ' The "PresentationPolicy" configuration decides what happens to the error. A True
