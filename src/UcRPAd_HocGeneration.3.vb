@@ -105,6 +105,9 @@ Partial Public Class UcRPAd_HocGeneration
                     If FendarenServices.ProcessingService.TransferRealFX(cmbFundCode.EditValue, dtpStartdate.EditValue, v_sMsg, v_sErr) Then
                         ShowWaitForm(False)
                         XtraMessageBox.Show(Trim(v_sMsg) & vbNewLine & Trim(v_sErr), MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Else
+                        ShowWaitForm(False)
+                        XtraMessageBox.Show(Trim(v_sMsg) & vbNewLine & Trim(v_sErr), MYLanguage.Hdr_Failed, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 Case 5
                     SetWaitFormText(MYLanguage.Str_GenCurrencyShadow, MYLanguage.Lbl_FundCode & " " & cmbFundCode.EditValue & ".")
@@ -190,7 +193,7 @@ Partial Public Class UcRPAd_HocGeneration
                     SetWaitFormText("ISS Holding Report", "")
                     ' DirectCast needs EditValue to hold a Date. Anything else throws and ends up
                     ' in the Catch block below.
-                    Dim v_ReportStream As IO.Stream = FendarenServices.UtilityService.GenerateAndDownloadISSHoldingReport(DirectCast(dtpStartdate.EditValue, Date), cmbFundGrpCode.EditValue)
+                    Using v_ReportStream As IO.Stream = FendarenServices.UtilityService.GenerateAndDownloadISSHoldingReport(DirectCast(dtpStartdate.EditValue, Date), cmbFundGrpCode.EditValue)
                     ' The date part uses MMddyyyy, so the 5th of March gives 0305 followed by the
                     ' four-digit year, just before ".txt".
                     Dim FileName As String = "1937 ROMPMY " & DirectCast(dtpStartdate.EditValue, Date).ToString("MMddyyyy") & ".txt"
@@ -212,6 +215,7 @@ Partial Public Class UcRPAd_HocGeneration
                     End Using
                     ShowWaitForm(False)
                     XtraMessageBox.Show("File has been downloaded successfully to the path " & SavePath, "ISS Holding Report", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End Using
                 Case 14
                     SetWaitFormText(MYLanguage.Str_ImpPriceExchUT, "")
                     ' Jobs 14 to 16 share the same wait text and result messages. Only the service
