@@ -24,11 +24,12 @@ Partial Public Class UcRPAd_HocGeneration
                 EnableCtl(arObjLock_All, True)
             End If
 
-            ' Resets the controls that only some branches change (ISS Holding Report and Generate
-            ' Daily Scheduler Report). Without this, their captions and buttons would stay on
-            ' screen after switching to another job.
+            ' Resets the controls that only some branches change (ISS Holding Report, Generate
+            ' Daily Scheduler Report and the Deutsche import). Without this, their captions and
+            ' buttons would stay on screen after switching to another job.
             LabelInvesttype.Text = MYLanguage.Lbl_InvestmentType
             btnEditSelectFolder.Visible = False
+            BtnMapFund.Visible = False
             cmbInvtype.Visible = True
             cmbExportType.Visible = False
             LblExportType.Visible = False
@@ -160,8 +161,7 @@ Partial Public Class UcRPAd_HocGeneration
                     sFundListCriteria = Nothing
                     btnGenerate.Text = MYLanguage.Btn_Generate
 
-                ' sFundListCriteria is not assigned here, so it keeps the value left by the
-                ' previously selected job. LabelControl9 is relabelled for cmbMasterId, which only
+                ' LabelControl9 is relabelled for cmbMasterId, which only
                 ' this job shows.
                 Case "Update Investment Type"
                     ' The reset at the top already enabled cmbInvtype; this job re-enables it
@@ -187,6 +187,7 @@ Partial Public Class UcRPAd_HocGeneration
                     LabelControl4.Text = MYLanguage.Lbl_FundCode
                     LabelControl5.Text = MYLanguage.Lbl_StockCode
                     LabelControl9.Text = MYLanguage.Lbl_MasterID
+                    sFundListCriteria = "ShadowFlag=0"
                     btnGenerate.Text = MYLanguage.Btn_Generate
 
                 Case "Portfolio Fund's Fees"
@@ -376,7 +377,7 @@ Partial Public Class UcRPAd_HocGeneration
                     txtRemarks.Text = ""
 
                     LabelControl2.Text = MYLanguage.Lbl_StartDate
-                    ' BtnMapFund is shown only for this job. No branch in this method hides it
+                    ' BtnMapFund is shown only for this job. The reset at the top hides it
                     ' again.
                     BtnMapFund.Visible = True
                     LabelControl4.Text = MYLanguage.Lbl_FundCode
