@@ -140,7 +140,7 @@ Partial Public Class UcRPAd_HocGeneration
             End Select
 
             ' This check is in addition to the index-based one above.
-            If cboGenerateType.SelectedText = "ISS Holding Report" Then
+            If cboGenerateType.Text = "ISS Holding Report" Then
                 If Not dvpISSHoldingReport.Validate Then bValidateControl = False
             End If
         Catch ex As Exception
@@ -239,9 +239,9 @@ Partial Public Class UcRPAd_HocGeneration
             ' Rule: the accounting date may equal or follow the maturity date but never precede
             ' it. An earlier date is reset to the maturity date after the warning.
             If e.Column.Name = "gcAccDate" Then
-                If DTCashMstHst(e.RowHandle)("gcAccDate") < DTCashMstHst(e.RowHandle)("MaturityDate") Then
+                If gvCshHolding.GetDataRow(e.RowHandle)("gcAccDate") < gvCshHolding.GetDataRow(e.RowHandle)("MaturityDate") Then
                     MessageBox.Show("Accounting date cannot be smaller than maturity date", MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    DTCashMstHst(e.RowHandle)("gcAccDate") = DTCashMstHst(e.RowHandle)("MaturityDate")
+                    gvCshHolding.GetDataRow(e.RowHandle)("gcAccDate") = gvCshHolding.GetDataRow(e.RowHandle)("MaturityDate")
                 End If
             End If
         Catch ex As Exception
@@ -333,7 +333,7 @@ Partial Public Class UcRPAd_HocGeneration
             If File.Exists(filePath) Then
                 Dim xlsPtr As IntPtr = IntPtr.Zero
 
-                Dim Worksh As Workbook = New Workbook()
+                Using Worksh As Workbook = New Workbook()
                 Worksh.LoadDocument(filePath)
                 Dim drUpload As DataRow
                 For ii As Integer = 0 To Worksh.Worksheets.Count - 1
@@ -373,6 +373,7 @@ Partial Public Class UcRPAd_HocGeneration
 
                     Next
                 Next
+                End Using
                 Return dt
             End If
 
@@ -381,6 +382,8 @@ Partial Public Class UcRPAd_HocGeneration
                 Dim xlsPtr As IntPtr = IntPtr.Zero
                 Throw
             End If
+        Finally
+            workbook.Dispose()
         End Try
     End Function
 
@@ -454,9 +457,10 @@ Partial Public Class UcRPAd_HocGeneration
 
     Private Sub BtnMapFund_Click(sender As Object, e As EventArgs) Handles BtnMapFund.Click
         Try
-            Dim fCTMMapFundListObj As New FormCTMMapFundList
-            ' Modal: the screen waits until the mapping list is closed.
-            fCTMMapFundListObj.ShowDialog()
+            Using fCTMMapFundListObj As New FormCTMMapFundList
+                ' Modal: the screen waits until the mapping list is closed.
+                fCTMMapFundListObj.ShowDialog()
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
