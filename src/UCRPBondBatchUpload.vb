@@ -64,7 +64,7 @@ Public Class UCRPBondBatchUpload
         ' if column A has no gaps. For example, a header plus three trades in A1:A4 gives 4, and
         ' the loop reads rows 2 to 4. The formula goes into the workbook loaded in memory and is
         ' not saved back to the file.
-        SourceWB.Worksheets.Item(0).Range.Item("Z1").Formula = "=COUNTA(RANGE(A:A))"
+        SourceWB.Worksheets.Item(0).Range.Item("Z1").Formula = "=COUNTA(A:A)"
         SourceWB.Worksheets(0).Calculate()
 
         For RecCount As Integer = 2 To CInt(SourceWB.Worksheets.Item(0).Range.Item("Z1").Value.ToString)

@@ -19,7 +19,7 @@ Partial Public Class UcRPAd_HocGeneration
 
         If openFileDialog1.FileName <> "" And openFileDialog1.FileName <> Nothing Then
             Dim sFileName As String = openFileDialog1.FileName
-            Dim workBook As Workbook = New Workbook()
+            Using workBook As Workbook = New Workbook()
             workBook.LoadDocument(openFileDialog1.FileName, DocumentFormat.Xlsx)
             workBook.Options.Culture = CultureInfo.CurrentCulture
 
@@ -29,7 +29,7 @@ Partial Public Class UcRPAd_HocGeneration
             dtHolidays.Columns.Add(New DataColumn("HolidayDate", GetType(Date)))
 
             Dim maxrows As Integer
-            workBook.Worksheets(0).Range("Z1").Formula = "=COUNTA(RANGE(A:A))"
+            workBook.Worksheets(0).Range("Z1").Formula = "=COUNTA(A:A)"
             workBook.Worksheets(0).Calculate()
             ' COUNTA counts the header in row 1, so a header plus 5 codes gives 6 and rows 2 to 6
             ' are read.
@@ -67,6 +67,7 @@ Partial Public Class UcRPAd_HocGeneration
             Dim iResult As Integer
             Call SDFCommonService.AddSecurityHoliday(dtHolidays, iResult)
 
+            End Using
         End If
 
         ret = True
