@@ -98,6 +98,14 @@ Public Class UcRPBDashBoard
             For i As Int32 = 0 To dtEquity.Rows.Count - 1
                 Dim row As DataRow = DtDashBoard.NewRow
                 row("ProductType") = "EQT"
+                If dtEquity(i).Status = "PENDING" Then
+                    row("Status") = "IN QUEUE"
+                ElseIf dtEquity(i).Status = "ALLOCATE" Then
+                    row("Status") = "ORDER TAKEN"
+                Else
+                    row("Status") = dtEquity(i).Status
+                End If
+
                 ' Only "SP" maps to BUY. Every other equity code, including an unknown one, shows
                 ' as SELL.
                 If dtEquity(i).qTrnCode = "SP" Then

@@ -6,7 +6,7 @@ Namespace RS_RadarStock
             Inherits FendarenDataTable(Of FoEqtPositionTrn_InstructionRow)
 
             Public Sub New()
-                MyBase.New("FoEqtPositionTrn_Instruction", "AlloMv", GetType(Decimal), "AlloPrice", GetType(Decimal), "NetProceed", GetType(Decimal), "OrderPrice", GetType(Decimal), "qCPCode", GetType(String), "qFundCode", GetType(String), "qRepresentativeID", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String))
+                MyBase.New("FoEqtPositionTrn_Instruction", "AlloMv", GetType(Decimal), "AlloPrice", GetType(Decimal), "NetProceed", GetType(Decimal), "OrderPrice", GetType(Decimal), "qCPCode", GetType(String), "qFundCode", GetType(String), "qRepresentativeID", GetType(String), "qStockCode", GetType(String), "qTrnCode", GetType(String), "Status", GetType(String))
             End Sub
 
             Public Function NewFoEqtPositionTrn_InstructionRow() As FoEqtPositionTrn_InstructionRow
@@ -99,6 +99,15 @@ Namespace RS_RadarStock
                 End Get
                 Set(ByVal value As String)
                     Me("qTrnCode") = value
+                End Set
+            End Property
+
+            Public Property Status As String
+                Get
+                    Return GetValue(Of String)("Status")
+                End Get
+                Set(ByVal value As String)
+                    Me("Status") = value
                 End Set
             End Property
         End Class
