@@ -429,8 +429,8 @@ Partial Public Class UcRPBNDEarlyMaturity
                     iDRow.Item("qStockCode") = DTHolBef(iRow).qStockCode
                     iDRow.Item("qProductType") = DTHolBef(iRow).qProductType
                     ' CDec fails on text that is not a number, so each amount box must hold a
-                    ' numeric value before this runs.
-                    iDRow.Item("UnitFaceValue") = DTHolBef(iRow).UnitFaceValue + (CDec(txtUnit.Text) * mul)
+                    ' numeric value before this runs. A lone dash in the unit box counts as zero.
+                    iDRow.Item("UnitFaceValue") = DTHolBef(iRow).UnitFaceValue + (If(txtUnit.Text = "-", 0, CDec(txtUnit.Text)) * mul)
                     iDRow.Item("CostSC") = DTHolBef(iRow).CostSC + (CDec(txtCost.Text) * mul)
                     ' The foreign-currency cost is the entered cost divided by the exchange rate,
                     ' rounded to 2 places away from zero. Example: 1000 at rate 3 gives 333.33,

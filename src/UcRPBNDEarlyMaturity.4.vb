@@ -80,7 +80,7 @@ Partial Public Class UcRPBNDEarlyMaturity
             End If
 
             ' Only type "D" allows several holding rows to be checked.
-            If Me.rgEditType.Properties.Items(itag).Tag = "D" Then
+            If itag <> -1 AndAlso Me.rgEditType.Properties.Items(itag).Tag = "D" Then
                 bMultiSelect = True
             Else
                 bMultiSelect = False
@@ -170,7 +170,7 @@ Partial Public Class UcRPBNDEarlyMaturity
                 Dim expenses As Decimal = If(Me.txtExpenses.Text = "", 0, CDec(Me.txtExpenses.Text))
                 Dim amortAccre As Decimal = If(Me.txtAmortAccre.Text = "", 0, CDec(Me.txtAmortAccre.Text))
                 Dim income As Decimal = If(Me.txtIncome.Text = "", 0, CDec(Me.txtIncome.Text))
-                Dim unit As Decimal = If(Me.txtUnit.Text = "", 0, CDec(Me.txtUnit.Text))
+                Dim unit As Decimal = If(Me.txtUnit.Text = "" OrElse Me.txtUnit.Text = "-", 0, CDec(Me.txtUnit.Text))
                 Dim price As Decimal = If(Me.txtPrice.Text = "", 0, CDec(Me.txtPrice.Text))
 
                 ' Units are always negative on this screen. Writing the flipped value re-raises
