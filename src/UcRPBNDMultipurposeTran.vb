@@ -375,6 +375,7 @@ Public Class UcRPBNDMultipurposeTran
                 End If
 
                 GetExchgRate()
+                GetCloseCycle()
 
 
             End If
@@ -421,6 +422,7 @@ Public Class UcRPBNDMultipurposeTran
                 End If
 
                 GetExchgRate()
+                GetCloseCycle()
 
             End If
 
