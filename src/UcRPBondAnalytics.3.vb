@@ -333,7 +333,7 @@ Partial Public Class UcRPBondAnalytics
 
                 ' An empty value shows no popup. Otherwise the text is converted to Double, and
                 ' non-numeric text raises into the exception policy.
-                Dim sRankValue As String = view.GetFocusedRowCellValue(IIf(sender.name = "gvFA1", gccFA1Items, gccFA2Items))
+                Dim sRankValue As String = If(info.InRow And Not view.IsGroupRow(info.RowHandle), view.GetFocusedRowCellValue(IIf(sender.name = "gvFA1", gccFA1Items, gccFA2Items)), "")
 
                 If sRankValue <> "" Then
                     Dim dRank As Double = sRankValue
@@ -393,7 +393,7 @@ Partial Public Class UcRPBondAnalytics
                     view.FocusedRowHandle = info.RowHandle
                 End If
 
-                Dim sStockCode As String = gvBondSim.GetFocusedRowCellValue(gccStockCode)
+                Dim sStockCode As String = If(info.InRow And Not view.IsGroupRow(info.RowHandle), gvBondSim.GetFocusedRowCellValue(gccStockCode), "")
                 Dim sMasterID As String = gvBondSim.GetFocusedRowCellValue(gccMasterID)
 
                 If sStockCode <> "" Then

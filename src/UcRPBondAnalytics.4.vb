@@ -38,11 +38,11 @@ Partial Public Class UcRPBondAnalytics
 
                 ' Focus moves to the clicked row only for a data row, never a group row, so
                 ' the value read below belongs to the row under the pointer.
+                Dim stockCode As String = ""
                 If Not (e.Button & Windows.Forms.MouseButtons.Right) = 0 And hi.InRow And (Not view.IsGroupRow(hi.RowHandle)) Then
                     view.FocusedRowHandle = hi.RowHandle
+                    stockCode = view.GetFocusedRowCellValue(gccDMStockCode)
                 End If
-
-                Dim stockCode As String = view.GetFocusedRowCellValue(gccDMStockCode)
                 If stockCode <> "" Then
                     ' Apostrophes are doubled so a stock code containing a quote cannot break
                     ' the filter expression. If no row matches, indexing (0) throws and the
@@ -433,7 +433,7 @@ Partial Public Class UcRPBondAnalytics
     End Sub
 #End Region
 
-    Private Sub txtCapitalInOut_EditValueChanged(sender As Object, e As EventArgs) Handles txtCapitalInOut.EditValueChanged
+    Private Sub txtCapitalInOut_EditValueChanged(sender As Object, e As EventArgs) Handles txtCapitalInOut.Validated
         Try
             If txtCapitalInOut.Text.Length <> 0 Then
                 ' FormatNumber uses two decimals, a leading zero and digit grouping, so

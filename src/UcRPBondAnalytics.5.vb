@@ -499,7 +499,7 @@ Partial Public Class UcRPBondAnalytics
                     view.FocusedRowHandle = info.RowHandle
                 End If
 
-                Dim qRank As String = gvOpType.GetFocusedRowCellValue(gccOpType)
+                Dim qRank As String = If(info.InRow And Not view.IsGroupRow(info.RowHandle), gvOpType.GetFocusedRowCellValue(gccOpType), "")
                 If qRank <> "" Then
                     ' The value goes through CDbl first so a rank stored with decimals, such as
                     ' "2.0", still converts.
