@@ -159,8 +159,9 @@ Partial Public Class UcRPBondAnalytics
                 componentlink.Component = CType(arPrint(i), IBasePrintable)
                 Composite.Links.Add(componentlink)
 
-                ' An empty link after each printed panel forces the next one onto a new page.
-                If arDPPrint.Count > 1 Then
+                ' An empty link after each printed panel that another visible panel follows forces
+                ' the next one onto a new page.
+                If arDPPrint.Skip(i + 1).Any(Function(p) p.Visibility = DevExpress.XtraBars.Docking.DockVisibility.Visible) Then
                     'Create a page break
                     Link = New Link()
                     AddHandler Link.CreateDetailArea, AddressOf Link_CreatePageBreak
