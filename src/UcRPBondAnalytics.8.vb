@@ -145,6 +145,7 @@ Partial Public Class UcRPBondAnalytics
 
         If dNewCapital <> 0 And calcTargetPerc.EditValue <> 0 Then
             xlApp = New Excel.Application
+            Try
 
             xlApp.Workbooks.Add(FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & "Bond Analytics Optimisation.xlsm")
 
@@ -193,11 +194,13 @@ Partial Public Class UcRPBondAnalytics
                 DTBA(iDTBA)("T1") = RecalcTPerc(DTBA(iDTBA), "T1")
             Next
             xlApp.Visible = True
+            Finally
             ' Closing without saving leaves the template workbook unchanged.
-            xlApp.ActiveWorkbook.Close(False)
+            If xlApp.ActiveWorkbook IsNot Nothing Then xlApp.ActiveWorkbook.Close(False)
             xlApp.Quit()
 
             ReleaseObject(xlApp)
+            End Try
 
             DTBA.AcceptChanges()
             GetWAvgBAMeasure()
@@ -269,7 +272,7 @@ Partial Public Class UcRPBondAnalytics
             DTOP.DefaultView.RowFilter = v_sOpType & " <> '' "
             DTOP.DefaultView.Sort = v_sOpType
 
-            gcOpType.DataSource = DTOP.DefaultView.ToTable
+            gcOpType.DataSource = DTOP.DefaultView
             gvOpType.BestFitColumns()
         End If
     End Sub
