@@ -946,7 +946,7 @@ Partial Class UcRPCashCapitalTrn
         Me.gvSCGrossProceed.FieldName = "UnitFaceValue"
         Me.gvSCGrossProceed.MinWidth = 24
         Me.gvSCGrossProceed.Name = "gvSCGrossProceed"
-        Me.gvSCGrossProceed.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "SCGrossProceed", "{0:#,##0.00;(#,##0.00);-}")})
+        Me.gvSCGrossProceed.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "UnitFaceValue", "{0:#,##0.00;(#,##0.00);-}")})
         Me.gvSCGrossProceed.Visible = True
         Me.gvSCGrossProceed.VisibleIndex = 9
         Me.gvSCGrossProceed.Width = 94
