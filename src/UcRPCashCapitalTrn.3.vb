@@ -16,7 +16,7 @@ Partial Public Class UcRPCashCapitalTrn
                     v_Obj.Range(v_sCol + ":" + v_sCol).NumberFormat = GetFormatString("DATE", 2)
                 Case "DECIMAL", "DOUBLE"
                     v_Obj.Range(v_sCol + ":" + v_sCol).NumberFormat = GetFormatString("MONEY", 2)
-                Case "FLOAT"
+                Case "FLOAT", "SINGLE"
                     v_Obj.Range(v_sCol + ":" + v_sCol).NumberFormat = GetFormatString("RATE", 2)
                 Case "INT16", "INT32", "INTEGER"
                     v_Obj.Range(v_sCol + ":" + v_sCol).NumberFormat = GetFormatString("CUST", 0)
