@@ -18,8 +18,8 @@ Partial Public Class UcRPCashCapitalTrn
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub btnBatchUpload_Click(sender As Object, e As EventArgs) Handles btnBatchUpload.Click
-        ' Created before the Try so the Catch block always has an instance to close and release.
-        Dim xlApp As New Excel.Application
+        ' Declared before the Try so the Catch block can close and release the instance once created.
+        Dim xlApp As Excel.Application = Nothing
 
         Try
             ShowWaitForm(True)
@@ -62,12 +62,14 @@ Partial Public Class UcRPCashCapitalTrn
                     If CType(xlWorkSheet.Range("A" & iRow).Value, String) = Nothing Then Exit For
 
                     xRow = dtCapital.NewRow
-                    ' Only columns A to H are tested here. J, M and N may be empty and get
+                    ' Columns A to I, K and L are tested here. J, M and N may be empty and get
                     ' defaults further down.
                     If CType(xlWorkSheet.Range("A" & iRow).Value, String) = Nothing Or CType(xlWorkSheet.Range("B" & iRow).Value, String) = Nothing Or
                    CType(xlWorkSheet.Range("C" & iRow).Value, String) = Nothing Or CType(xlWorkSheet.Range("D" & iRow).Value, String) = Nothing Or
                    CType(xlWorkSheet.Range("E" & iRow).Value, String) = Nothing Or CType(xlWorkSheet.Range("F" & iRow).Value, String) = Nothing Or
-                   CType(xlWorkSheet.Range("G" & iRow).Value, String) = Nothing Or CType(xlWorkSheet.Range("H" & iRow).Value, String) = Nothing Then
+                   CType(xlWorkSheet.Range("G" & iRow).Value, String) = Nothing Or CType(xlWorkSheet.Range("H" & iRow).Value, String) = Nothing Or
+                   CType(xlWorkSheet.Range("I" & iRow).Value, String) = Nothing Or CType(xlWorkSheet.Range("K" & iRow).Value, String) = Nothing Or
+                   CType(xlWorkSheet.Range("L" & iRow).Value, String) = Nothing Then
                         ShowWaitForm(False)
                         MessageBox.Show("Column A-L: Empty value found at Row " & iRow.ToString & ". " & vbNewLine & "Please check again.", "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         ' Exit For still falls through to the workbook cleanup and grid refresh
@@ -243,9 +245,11 @@ Partial Public Class UcRPCashCapitalTrn
             ShowWaitForm(False)
             ExceptionPolicy.HandleException(Ex, "PresentationPolicy")
             ' On any failure, all open workbooks are closed and Excel is quit and released.
-            xlApp.Workbooks.Close()
-            xlApp.Quit()
-            releaseObject(xlApp)
+            If xlApp IsNot Nothing Then
+                xlApp.Workbooks.Close()
+                xlApp.Quit()
+                releaseObject(xlApp)
+            End If
             Exit Sub
         End Try
     End Sub
@@ -253,7 +257,7 @@ Partial Public Class UcRPCashCapitalTrn
     Private Function GetMaxRecord(v_ObjSheet As Excel.Worksheet) As Integer
         'Declaration
         Dim iResult As Integer
-        Dim xlApp As New Excel.Application
+        Dim xlApp As Excel.Application = v_ObjSheet.Application
 
         Try
             ' CountA counts every non-empty cell in column B, including the header. So the loop

@@ -290,7 +290,7 @@ Partial Public Class UcRPCashCapitalTrn
     End Sub
 
     Private Sub btnGenFile_Click(sender As Object, e As EventArgs) Handles btnGenFile.Click
-        Dim xlsApp As New Microsoft.Office.Interop.Excel.Application
+        Dim xlsApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim o_Filepath As String = Nothing
 
@@ -300,6 +300,7 @@ Partial Public Class UcRPCashCapitalTrn
                 FileDialog.FilterIndex = 3
 
                 If FileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    xlsApp = New Microsoft.Office.Interop.Excel.Application
                     o_Filepath = FileDialog.FileName
 
                     Dim oDataSet As DataSet = New DataSet
