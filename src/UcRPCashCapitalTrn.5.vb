@@ -20,7 +20,8 @@ Partial Public Class UcRPCashCapitalTrn
 
                 Dim iIndex As Integer
                 iIndex = gvCapital.FocusedRowHandle
-                dtCapital.Rows.RemoveAt(iIndex)
+                Dim drFocused As DataRow = gvCapital.GetDataRow(iIndex)
+                If drFocused IsNot Nothing Then dtCapital.Rows.Remove(drFocused)
             End If
 
         Catch ex As Exception
