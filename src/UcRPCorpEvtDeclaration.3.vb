@@ -141,8 +141,8 @@ Partial Class UcRPCorpEvtDeclaration
         txtExePrice.SuperTip = GetSuperTips(MYLanguage.Stt_CorpExercisePrice, MYLanguage.Stc_CorpExercisePrice)
         dtMaturityDate.SuperTip = GetSuperTips(MYLanguage.Stt_MaturityDate, MYLanguage.Stc_RightMaturityDateExp)
         txtDividendRate.SuperTip = GetSuperTips(MYLanguage.Stt_GrossDividend, MYLanguage.Stt_EnterTaxDivdend)
-        txtTEDividendRate.SuperTip = GetSuperTips(MYLanguage.Stt_DivTaxRate, MYLanguage.Stc_DivTaxRate)
-        txtTax.SuperTip = GetSuperTips(MYLanguage.Stt_DivTaxExempt, MYLanguage.Stc_DivTaxExempt)
+        txtTEDividendRate.SuperTip = GetSuperTips(MYLanguage.Stt_DivTaxExempt, MYLanguage.Stc_DivTaxExempt)
+        txtTax.SuperTip = GetSuperTips(MYLanguage.Stt_DivTaxRate, MYLanguage.Stc_DivTaxRate)
 
         txtOthDivFeeRate.SuperTip = GetSuperTips(MYLanguage.Stt_OthDivFeeRate, MYLanguage.Stc_OthDivFeeRate)
         cboRoundingOpt.SuperTip = GetSuperTips(MYLanguage.Stt_RoundOption, MYLanguage.Stc_RoundOption)
