@@ -399,8 +399,13 @@ Partial Public Class UcRPCorpEvtDeclaration
                 BtnCorpSave.Text = MYLanguage.Btn_Edit
 
                 txtReinvestPrice.Text = v_dtEvtTrn(0).ReinvestmentPrice
-                dtReinvestmentDate.Text = v_dtEvtTrn(0).MaturityDate
-                dtReinvestmentDate.Enabled = True
+                If v_dtEvtTrn(0).qTrnCode.Trim = "SD" Or v_dtEvtTrn(0).qTrnCode.Trim = "SI" Then
+                    dtReinvestmentDate.Text = v_dtEvtTrn(0).MaturityDate
+                    dtReinvestmentDate.Enabled = True
+                Else
+                    dtReinvestmentDate.DateTime = CDate("1-JAN-3000")
+                    dtReinvestmentDate.Enabled = False
+                End If
 
                 ' Only a declaration whose Uploaded flag is "F" can be saved again; any other
                 ' value disables the save button.
