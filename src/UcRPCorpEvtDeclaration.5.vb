@@ -283,11 +283,10 @@ Partial Public Class UcRPCorpEvtDeclaration
                                     drFreezeTrnLog.KeyinDate = DateTime.Now
                                     drFreezeTrnLog.KeyInBy = SecurityManager.CurrentUser.U_ID
                                     drFreezeTrnLog.FreezeType = "F"
-                                    ' The log stores the negated running total after the units are
-                                    ' added, not this event's units alone. With 1,000 already
-                                    ' frozen and 200 new, FreezeUnit becomes 1,200 and the log
-                                    ' gets -1,200.
-                                    drFreezeTrnLog.FreezeUnit = dtAddFreezeUnit(0).FreezeUnit * -1
+                                    ' The log stores this event's added units alone, negated, not
+                                    ' the running total. With 1,000 already frozen and 200 new,
+                                    ' FreezeUnit becomes 1,200 and the log gets -200.
+                                    drFreezeTrnLog.FreezeUnit = BandedGridViewAfCorp.GetRowCellValue(rwCount, gcAfCorpTranUFV) * -1
 
                                     dtFreezeTrnLog.Rows.Add(drFreezeTrnLog)
 
