@@ -48,8 +48,10 @@ Partial Public Class UcRPCorpEvtDeclaration
             gcAfCorpIncomePur.OptionsColumn.AllowEdit = False
             gcAfCorpIncomePur.AppearanceCell.BackColor = Color.White
 
-            gcAfCorpCustFeeFC.AppearanceCell.BackColor = Color.LightGoldenrodYellow
-            gcAfCorpCustFeeCC.AppearanceCell.BackColor = Color.LightGoldenrodYellow
+            gcAfCorpCustFeeFC.OptionsColumn.AllowEdit = False
+            gcAfCorpCustFeeFC.AppearanceCell.BackColor = Color.White
+            gcAfCorpCustFeeCC.OptionsColumn.AllowEdit = False
+            gcAfCorpCustFeeCC.AppearanceCell.BackColor = Color.White
 
             Select Case v_iSetStatus
                 Case 1
@@ -59,7 +61,7 @@ Partial Public Class UcRPCorpEvtDeclaration
 
                     gcAfCorpTaxExProceed.OptionsColumn.AllowEdit = True
                     gcAfCorpTaxExProceed.AppearanceCell.BackColor = Color.LightGoldenrodYellow
-                    gcAfCorpTaxAProceed.BestFit()
+                    gcAfCorpTaxExProceed.BestFit()
 
                     gcAfCorpGrossProceed.BestFit()
 
@@ -201,7 +203,7 @@ Partial Public Class UcRPCorpEvtDeclaration
                     ' For SI, the gross proceed is the taxable part plus the exempt part. For
                     ' example, 80 taxable and 20 exempt give 100.
                     oDt.Rows(m).Item("GrossProceed") = oDt.Rows(m).Item("TaxAProceed") + oDt.Rows(m).Item("TaxExProceed")
-                    oDt.Rows(m).Item("NetProceed") = oDt.Rows(m).Item("TaxAProceed") + oDt.Rows(m).Item("TaxExProceed") - -oDt.Rows(m).Item("OthCharges") - oDt.Rows(m).Item("Tax")
+                    oDt.Rows(m).Item("NetProceed") = oDt.Rows(m).Item("TaxAProceed") + oDt.Rows(m).Item("TaxExProceed") - oDt.Rows(m).Item("OthCharges") - oDt.Rows(m).Item("Tax")
                 Next
 
                 GridControlCorp.DataSource = oDt
