@@ -378,7 +378,7 @@ Partial Class UcUTFCorporateEvt
         Me.RadioGroupRatio.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.RadioGroupRatio.Properties.Appearance.Options.UseBackColor = True
         Me.RadioGroupRatio.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.RadioGroupRatio.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Old Unit/New Bonus Unit"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "(New Total Units - Old Units)/ Old Units"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "User Define Ratio")})
+        Me.RadioGroupRatio.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Old Unit/New Bonus Unit"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "(New Total Units - Old Units)/ Old Units"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "User Define Ratio")})
         Me.RadioGroupRatio.Size = New System.Drawing.Size(215, 105)
         Me.RadioGroupRatio.TabIndex = 2
         '
