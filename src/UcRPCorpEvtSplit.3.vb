@@ -256,7 +256,7 @@ Partial Public Class UcRPCorpEvtSplit
                 End If
             End If
 
-            If sFieldName <> "qCPCode" And sFieldName <> "ContractNote" Then
+            If sFieldName <> "qCPCode" And sFieldName <> "ContractNote" And UCase(view.Name) = "GVSPLITTRAN" Then
                 'System allow SDVD Subs,Opening, EQTEE, EQTALO and Corp Entitlement will auto calculate
                 'System allowed Normal transaction nature of "SI" input SCIncPur for EQTSI
                 If varOData(0).Item(sFieldName) = 0 Or _
