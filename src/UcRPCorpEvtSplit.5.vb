@@ -22,7 +22,7 @@ Partial Public Class UcRPCorpEvtSplit
                 With gvBSplitTran
                     If e.Column.FieldName = "SCNetProceed" Or e.Column.FieldName = "SCGrossProceed" Or e.Column.FieldName = "UFV" Or e.Column.FieldName = "CostSC" Then
                         Dim dQty As Double
-                        Dim iNewRowIndex As Integer = e.RowHandle
+                        Dim iNewRowIndex As Integer = gvBSplitTran.GetDataSourceRowIndex(e.RowHandle)
                         ' The ratio of the edited value to the original value of the same column,
                         ' e.g. an original net proceed of 1000 edited to 250 gives 0.25, so every
                         ' amount below is scaled to a quarter.
@@ -44,26 +44,26 @@ Partial Public Class UcRPCorpEvtSplit
                         ' amounts already scaled above, so this must come after them.
                         If e.Column.FieldName = "SCNetProceed" Then
                             ''if sell net proceed modified, then calculate back the gross proceed
-                            DTSB(iNewRowIndex).SCGrossProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + IIf(cmbTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
-                            DTSB(iNewRowIndex).UFV = Math.Round((Convert.ToDouble(DR(0).UFV) * dQty), 2, MidpointRounding.AwayFromZero)
                             DTSB(iNewRowIndex).CostSC = Math.Round((Convert.ToDouble(DR(0).CostSC) * dQty), 2, MidpointRounding.AwayFromZero)
+                            DTSB(iNewRowIndex).SCGrossProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + IIf(cmbBatchTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
+                            DTSB(iNewRowIndex).UFV = Math.Round((Convert.ToDouble(DR(0).UFV) * dQty), 2, MidpointRounding.AwayFromZero)
                         End If
                         If e.Column.FieldName = "SCGrossProceed" Then
                             ''if sell gross proceed modified, then calculate back the net proceed
-                            DTSB(iNewRowIndex).SCNetProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + DTSB(iNewRowIndex).SCOthCharges + DTSB(iNewRowIndex).SCTaxAmt + IIf(cmbTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
-                            DTSB(iNewRowIndex).UFV = Math.Round((Convert.ToDouble(DR(0).UFV) * dQty), 2, MidpointRounding.AwayFromZero)
                             DTSB(iNewRowIndex).CostSC = Math.Round((Convert.ToDouble(DR(0).CostSC) * dQty), 2, MidpointRounding.AwayFromZero)
+                            DTSB(iNewRowIndex).SCNetProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + DTSB(iNewRowIndex).SCOthCharges + DTSB(iNewRowIndex).SCTaxAmt + IIf(cmbBatchTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
+                            DTSB(iNewRowIndex).UFV = Math.Round((Convert.ToDouble(DR(0).UFV) * dQty), 2, MidpointRounding.AwayFromZero)
 
                         End If
                         If e.Column.FieldName = "UFV" Then
                             ''if UFV modified, then re-calc gross and net proceed
-                            DTSB(iNewRowIndex).SCGrossProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + IIf(cmbTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
-                            DTSB(iNewRowIndex).SCNetProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + DTSB(iNewRowIndex).SCOthCharges + DTSB(iNewRowIndex).SCTaxAmt + IIf(cmbTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
                             DTSB(iNewRowIndex).CostSC = Math.Round((Convert.ToDouble(DR(0).CostSC) * dQty), 2, MidpointRounding.AwayFromZero)
+                            DTSB(iNewRowIndex).SCGrossProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + IIf(cmbBatchTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
+                            DTSB(iNewRowIndex).SCNetProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + DTSB(iNewRowIndex).SCOthCharges + DTSB(iNewRowIndex).SCTaxAmt + IIf(cmbBatchTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
                         End If
                         If e.Column.FieldName = "CostSC" Then
-                            DTSB(iNewRowIndex).SCGrossProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + IIf(cmbTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
-                            DTSB(iNewRowIndex).SCNetProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + DTSB(iNewRowIndex).SCOthCharges + DTSB(iNewRowIndex).SCTaxAmt + IIf(cmbTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
+                            DTSB(iNewRowIndex).SCGrossProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + IIf(cmbBatchTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
+                            DTSB(iNewRowIndex).SCNetProceed = DTSB(iNewRowIndex).SCTEDiv + DTSB(iNewRowIndex).SCTaxDiv + DTSB(iNewRowIndex).SCOthCharges + DTSB(iNewRowIndex).SCTaxAmt + IIf(cmbBatchTrnCode.EditValue = "SI", 0, DTSB(iNewRowIndex).CostSC)
                             DTSB(iNewRowIndex).UFV = Math.Round((Convert.ToDouble(DR(0).UFV) * dQty), 2, MidpointRounding.AwayFromZero)
                         End If
                     End If
