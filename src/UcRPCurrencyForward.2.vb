@@ -266,10 +266,11 @@ Partial Public Class UcRPCurrencyForward
             ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Up Then
                 Select Case UCase(sender.Name)
                     Case "CMBCURRPAIR"
-                        Dim frm = New FormCurrencyPairSdf
-                        ' ShowDialog blocks until the form closes. The combo list is not reloaded
-                        ' afterwards; the Close-kind button does that.
-                        frm.ShowDialog()
+                        Using frm = New FormCurrencyPairSdf
+                            ' ShowDialog blocks until the form closes. The combo list is not reloaded
+                            ' afterwards; the Close-kind button does that.
+                            frm.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
