@@ -30,12 +30,12 @@ Partial Public Class UcRPCurrencyForward
             Dim TotalQuan As Double = 0
             Dim sErrorMsg As String = ""
 
-            ' The running sum is written to HoldingLeft only on the row whose next row has a
-            ' different qMasterID. Every other row gets 0. For three consecutive WC rows of one
+            ' The running sum is written to HoldingLeft only on the row whose next row is not a WC
+            ' row of the same qMasterID. Every other row gets 0. For three consecutive WC rows of one
             ' qMasterID with face values -100, -50 and -30, HoldingLeft becomes 0, 0, -180.
             For i = 0 To GridView1.RowCount - 1
                 If GridView1.GetRowCellValue(i, "qTrnCode") = "WC" Then
-                    If GridView1.GetRowCellValue(i, "qMasterID") = GridView1.GetRowCellValue(i + 1, "qMasterID") Then
+                    If GridView1.GetRowCellValue(i, "qMasterID") = GridView1.GetRowCellValue(i + 1, "qMasterID") AndAlso GridView1.GetRowCellValue(i + 1, "qTrnCode") = "WC" Then
                         TotalQuan += GridView1.GetRowCellValue(i, "DEV_FaceValue")
                         GridView1.SetRowCellValue(i, "HoldingLeft", 0)
                     Else
