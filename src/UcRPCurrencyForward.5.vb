@@ -66,10 +66,12 @@ Partial Public Class UcRPCurrencyForward
                         If cmbBuySell.EditValue.ToString.ToUpper = "SELL" Then
                             If DEV_FaceValue > 0 Then
                                 view2.SetRowCellValue(e.RowHandle, e.Column, -1 * DEV_FaceValue)
+                                Exit Sub
                             End If
                         ElseIf cmbBuySell.EditValue.ToString.ToUpper = "BUY" Then
                             If DEV_FaceValue < 0 Then
                                 view2.SetRowCellValue(e.RowHandle, e.Column, Math.Abs(DEV_FaceValue))
+                                Exit Sub
                             End If
                         End If
                     End If
@@ -122,7 +124,7 @@ Partial Public Class UcRPCurrencyForward
                             CalcSettleAmt.Value = SettledBase
                         End If
                     Else
-                        If e.Value <> 0 And CalcExRateBnk.Value <> 0 Then
+                        If e.Value <> 0 And CalcExRateBnk.Value <> 0 And (cmbHedgeCurr.Text = HedgeCurrency Or CalcCloseRefPrice.Value <> 0) Then
 
                             If cmbHedgeCurr.Text = HedgeCurrency Then
                                 SettledForwardPrice = Math.Round(CalcFwdPointBnk.Value + CalcExRateBnk.Value, 8, MidpointRounding.AwayFromZero)

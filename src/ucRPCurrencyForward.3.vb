@@ -339,7 +339,7 @@ Partial Public Class UcRPCurrencyForward
                         Else
                             For iRow = 0 To GridView1.RowCount - 1
                                 With GridView1
-                                    If .GetRowCellValue(iRow, "DEV_FaceValue") <> 0 Then
+                                    If .GetRowCellValue(iRow, "DEV_FaceValue") <> 0 And (cmbHedgeCurr.Text = sHedgeCurr Or CalcCloseRefPrice.Value <> 0) Then
                                         If cmbHedgeCurr.Text = sHedgeCurr Then
 
                                             decNewFwdRate = Math.Round(CalcFwdPointBnk.Value + CalcExRateBnk.Value, 8, MidpointRounding.AwayFromZero)
