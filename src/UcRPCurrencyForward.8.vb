@@ -538,19 +538,19 @@ Partial Public Class UcRPCurrencyForward
 
                 End If
                 'release
-                xlApp.DisplayAlerts = False
-                Call xlApp.Workbooks.Close()
-                Call xlApp.Quit()
                 Dim iExcelHwnd As New IntPtr
                 'Get Excel Process ID
                 iExcelHwnd = New IntPtr(xlApp.Parent.Hwnd)
+                ' The Excel process ID is found from its main window handle and then killed, so no
+                ' Excel process is left running after the import.
+                GetWindowThreadProcessId(iExcelHwnd, processID)
+                xlApp.DisplayAlerts = False
+                Call xlApp.Workbooks.Close()
+                Call xlApp.Quit()
                 ' Forcing a collection and waiting for finalizers lets any unreferenced COM
                 ' wrappers release their hold on Excel before the process is ended.
                 GC.Collect()
                 GC.WaitForPendingFinalizers()
-                ' The Excel process ID is found from its main window handle and then killed, so no
-                ' Excel process is left running after the import.
-                GetWindowThreadProcessId(iExcelHwnd, processID)
 
                 'kill it
                 Call System.Diagnostics.Process.GetProcessById(processID).Kill()
@@ -561,21 +561,23 @@ Partial Public Class UcRPCurrencyForward
             ' The same Excel shutdown is done before the exception is rethrown. It runs only when
             ' the policy asks for a rethrow.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
-                Dim iExcelHwnd As New IntPtr
-                'Get Excel Process ID
-                iExcelHwnd = New IntPtr(xlApp.Parent.Hwnd)
+                If xlApp IsNot Nothing Then
+                    Dim iExcelHwnd As New IntPtr
+                    'Get Excel Process ID
+                    iExcelHwnd = New IntPtr(xlApp.Parent.Hwnd)
+                    Dim processID As Integer = Nothing
+                    GetWindowThreadProcessId(iExcelHwnd, processID)
 
-                xlApp.DisplayAlerts = False
-                Call xlApp.Workbooks.Close()
-                Call xlApp.Quit()
+                    xlApp.DisplayAlerts = False
+                    Call xlApp.Workbooks.Close()
+                    Call xlApp.Quit()
 
-                GC.Collect()
-                GC.WaitForPendingFinalizers()
-                Dim processID As Integer = Nothing
-                GetWindowThreadProcessId(iExcelHwnd, processID)
+                    GC.Collect()
+                    GC.WaitForPendingFinalizers()
 
-                'kill it
-                Call System.Diagnostics.Process.GetProcessById(processID).Kill()
+                    'kill it
+                    Call System.Diagnostics.Process.GetProcessById(processID).Kill()
+                End If
                 Throw
             End If
         End Try
