@@ -50,6 +50,7 @@ Partial Public Class UcRPCurrencyForward
         Try
 
             szSheetName = "Transaction"
+            xlApp = Nothing
             xlApp = New Microsoft.Office.Interop.Excel.Application
 
             Dim XlWinPtr As System.IntPtr
@@ -347,9 +348,13 @@ Partial Public Class UcRPCurrencyForward
             ' by the exception policy.
             FormWaiting.Close()
 
-            ' Excel is cleaned up and killed only when the policy asks for a rethrow. Otherwise
-            ' the exception is swallowed and Excel is left running.
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            r_bImport = False
+
+            ' Excel is cleaned up and killed here only when the policy asks for a rethrow. Otherwise
+            ' the exception is swallowed and btnImport_Click closes and kills Excel after this
+            ' returns.
+            Dim bRethrow As Boolean = ExceptionPolicy.HandleException(ex, "PresentationPolicy")
+            If bRethrow AndAlso xlApp IsNot Nothing Then
                 Dim XlWinPtr As System.IntPtr
 
                 XlWinPtr = New IntPtr(0)
@@ -370,7 +375,9 @@ Partial Public Class UcRPCurrencyForward
                 ' Quit alone may leave the Excel process alive while references remain, so the
                 ' process found through the window handle is killed outright.
                 System.Diagnostics.Process.GetProcessById(t_pid).Kill() 'Kill the new instance of Excel.
+            End If
 
+            If bRethrow Then
                 ' A bare Throw rethrows the exception with its original stack trace.
                 Throw
 
