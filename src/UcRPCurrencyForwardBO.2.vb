@@ -275,10 +275,11 @@ Partial Public Class UcRPCurrencyForwardBO
                 ' lookups it does nothing.
                 Select Case UCase(sender.name)
                     Case "CMBCURRPAIR"
-                        Dim frmCurrencyPairSdf As New FormCurrencyPairSdf
-                        ' The list is not refreshed after the dialog closes. A pair added there
-                        ' appears on the next drop-down, which reloads.
-                        frmCurrencyPairSdf.ShowDialog()
+                        Using frmCurrencyPairSdf As New FormCurrencyPairSdf
+                            ' The list is not refreshed after the dialog closes. A pair added there
+                            ' appears on the next drop-down, which reloads.
+                            frmCurrencyPairSdf.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
