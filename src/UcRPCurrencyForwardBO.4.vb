@@ -103,7 +103,7 @@ Partial Public Class UcRPCurrencyForwardBO
                     ' "/". When the hedge currency matches it, rates are used as quoted; otherwise
                     ' they are inverted.
                     strHedgCurr = GetParam(cmbCurrPair.Text, "/", 1).ToString
-                    If CalcFaceValue.Value <> 0 And CalcExRateClient.Value <> 0 Then
+                    If CalcFaceValue.Value <> 0 And CalcExRateClient.Value <> 0 And (cmbHedgeCurr.Text = strHedgCurr Or CalcListRefPrice.Value <> 0) Then
                         If cmbHedgeCurr.Text = strHedgCurr Then
                             ' Quoted path: forward price is points plus rate, rounded to 8 places
                             ' away from zero. For example, points 0.0025 and rate 1.2500 give
@@ -162,7 +162,7 @@ Partial Public Class UcRPCurrencyForwardBO
                     End If
 
                     'Ref Amount
-                    If sender.Value <> 0 And CalcExRateClient.Value <> 0 Then
+                    If sender.Value <> 0 And CalcExRateClient.Value <> 0 And (cmbHedgeCurr.Text = strHedgCurr Or CalcListRefPrice.Value <> 0) Then
                         If cmbHedgeCurr.Text = strHedgCurr Then
                             decFwdPrice = Math.Round(CalcFwdPtClient.Value + CalcExRateClient.Value, 8, MidpointRounding.AwayFromZero)
                             dbSettledAmt = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(((decFwdPrice - CalcListRefPrice.Value) * sender.Value), cmbSettledCurr.EditValue)
@@ -252,9 +252,10 @@ Partial Public Class UcRPCurrencyForwardBO
             End If
 
         Catch ex As Exception
-            ' Unlike the other handlers, this one rethrows whatever the policy returns.
-            ExceptionPolicy.HandleException(ex, "PresentationPolicy")
-            Throw
+            Const RETHROW_EXCEPTION As Boolean = True
+            If (ExceptionPolicy.HandleException(ex, "PresentationPolicy") = RETHROW_EXCEPTION) Then
+                Throw
+            End If
         End Try
     End Sub
 
