@@ -161,6 +161,7 @@ Partial Public Class UcRPCurrencyForwardBO
             objMatTrnListing.Initialize()
             objMatTrnListing.ShowDialog()
             DTGrid = objMatTrnListing.ReturnSelectedTran()
+            objMatTrnListing.Dispose()
 
             ' A cancelled or empty selection leaves the form as it was. Only the cursor is
             ' restored.
