@@ -151,6 +151,7 @@ Partial Public Class UcRPCurrencyForward
             fmCurrencyFwdHolding.ShowDialog()
             DTGrid = New DataTable
             DTGrid = fmCurrencyFwdHolding.ReturnSelectedTran
+            fmCurrencyFwdHolding.Dispose()
 
             ' A Nothing result means no selection was returned from the holding form, so the
             ' screen is left unchanged.

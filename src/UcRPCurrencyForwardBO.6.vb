@@ -19,6 +19,7 @@ Partial Public Class UcRPCurrencyForwardBO
             objListHold.ShowDialog()
 
             DTGrid = objListHold.ReturnSelectedTran()
+            objListHold.Dispose()
 
             ' A cancelled or empty selection resets the screen to close mode with the first
             ' transaction type locked.
@@ -170,7 +171,7 @@ Partial Public Class UcRPCurrencyForwardBO
     End Sub
     Private Sub dtpMaturityDate_EditValueChanged(sender As Object, e As EventArgs) Handles dtpMaturityDate.EditValueChanged
         Try
-            If dtpMaturityDate.EditValue IsNot Nothing Or dtpTradeDate.EditValue IsNot Nothing Then
+            If dtpMaturityDate.EditValue IsNot Nothing AndAlso dtpTradeDate.EditValue IsNot Nothing Then
 
                 ' The fixing date is two steps back from maturity by GetWeekDay. If that lands on
                 ' or before the trade date, the fixing date falls back to maturity itself, so it
@@ -210,6 +211,7 @@ Partial Public Class UcRPCurrencyForwardBO
         Try
             Dim objChg As New FormCurrencyFwdChgValCode
             objChg.ShowDialog()
+            objChg.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
