@@ -325,7 +325,7 @@ Public Class UcRPCustodianSDF
             Dim dsCustodian As FendarenServiceRef.RS_SDFCP.dsSDFCP.paaAAACustodianSdfCountry_SelectDataTable
             dsCustodian = New FendarenServiceRef.RS_SDFCP.dsSDFCP.paaAAACustodianSdfCountry_SelectDataTable
             dsCustodian = FendarenServices.SDFCPService.GetCustodian()
-            grdCustodian.DataSource = dsCustodian.Select("qCPCode='" & Replace(CStr(CMBCPCodeS.EditValue), "'", "''") & "' and qFundCode='" & Replace(CStr(CMBFundCodeS.EditValue), "'", "''") & "' ")
+            grdCustodian.DataSource = New DataView(dsCustodian, "qCPCode='" & Replace(CStr(CMBCPCodeS.EditValue), "'", "''") & "' and qFundCode='" & Replace(CStr(CMBFundCodeS.EditValue), "'", "''") & "' ", "", DataViewRowState.CurrentRows)
             If gcCustodian.RowCount = 0 Then
                 MessageBox.Show("No record to list", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
