@@ -62,8 +62,8 @@ Partial Public Class UcRPDEVDealEntryScr
         sGridColList += "|UnderLyingAsset|CapValue,Double,0|FloorValue,Double,0|DigitalBarrierInOut|StrikePrice,Double,0|CallPut|DerType"
         dt = QuickDTColumn(dt, sGridColList)
 
-        ' The grid gets a new empty table on every call, whatever v_bClearGrid is.
-        grdMain.DataSource = dt
+        ' The grid gets a new empty table only when v_bClearGrid is True.
+        If v_bClearGrid Then grdMain.DataSource = dt
         dtpFAMaturityDate.Enabled = False
         dtpLNMaturityDate.Enabled = False
         dtpOPMaturityDate.Enabled = False
