@@ -342,7 +342,7 @@ Partial Class UcRPDEVDealEntryScr
         Me.CalcCFExRate.Tag = "CF"
         ConditionValidationRule13.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.NotEquals
         ConditionValidationRule13.ErrorText = "Enter Exchange rate"
-        ConditionValidationRule13.Value2 = 0
+        ConditionValidationRule13.Value1 = 0
         Me.DxCF.SetValidationRule(Me.CalcCFExRate, ConditionValidationRule13)
         ' LblOpenRefPrice
         Me.LblOpenRefPrice.Appearance.Options.UseTextOptions = True
