@@ -177,7 +177,7 @@ Partial Public Class UcRPDEVDealEntryScr
             Case "UnderLyingAsset"
                 Select Case v_sDerType
                     Case "OP" : Return cmbOPUnderlyingAsset
-                    Case Else : Return cmbOPUnderlyingAsset
+                    Case Else : Return New MyObj With {.EditValue = ""}
                 End Select
             Case "CapValue"
                 Select Case v_sDerType
