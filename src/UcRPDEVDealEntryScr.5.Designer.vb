@@ -89,7 +89,7 @@ Partial Class UcRPDEVDealEntryScr
         Me.CalcFACostPrice.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.CalcFACostPrice.Properties.Appearance.Options.UseBackColor = True
         Me.CalcFACostPrice.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Clear)})
-        Me.CalcFACostPrice.Properties.DisplayFormat.FormatString = "###,##0.0000;###,##0.0000)"
+        Me.CalcFACostPrice.Properties.DisplayFormat.FormatString = "###,##0.0000;(###,##0.0000)"
         Me.CalcFACostPrice.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
         Me.CalcFACostPrice.Properties.Mask.EditMask = "n12"
         Me.CalcFACostPrice.Size = New System.Drawing.Size(122, 22)
