@@ -67,8 +67,8 @@ Partial Public Class UcRPDEVDealEntryScr
 
     Private dtBoBizDate As DateTime = FendarenServices.UtilityService.GetBoBizDate(1, 0)
     Private dtRollCheckDate As DateTime = FendarenServices.UtilityService.GetCompanySetting("RollCheckDate")
-    Dim g_iRoundDecPoint As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundOption")
-    Dim g_iRoundOpt As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundDecPoint")
+    Dim g_iRoundDecPoint As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundDecPoint")
+    Dim g_iRoundOpt As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundOption")
     Dim bCheckLimit As Boolean = False
     Dim DT_StockDetail As New RS_UtilityService.dsSDFGeneral.GeneralLookUpDataTable
     Dim ObjPic As System.Drawing.Image = My.Resources.Derivative
