@@ -45,9 +45,9 @@ Partial Public Class UcRPDEVEventMngt
                     If (DR("ParcelID") = iParcel) And (DR("PeriodNo") = iPeriod) Then
                         'update
                         DR("KIFractionalPrice") = e.Value
-                        ' Residual cash is price times fractional unit times rate, rounded to the
-                        ' stock currency. For example, 10 * 0.4 * 1.5 gives 6.0 before rounding.
-                        DR("KIResidualCash") = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(e.Value * DR("KIFractionalUnit") * DR("ExRateSCUC"), _
+                        ' Residual cash is price times fractional unit divided by rate, rounded to the
+                        ' stock currency. For example, 10 * 0.4 / 1.6 gives 2.5 before rounding.
+                        DR("KIResidualCash") = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound((e.Value * DR("KIFractionalUnit")) / DR("ExRateSCUC"), _
                                                                                                   DR("StockCurrency"))
                     End If
                 Next
@@ -75,7 +75,7 @@ Partial Public Class UcRPDEVEventMngt
                             ' The fractional unit is the part lost by rounding. If 24.6 rounds to
                             ' 24, this is 0.6.
                             DR("KIFractionalUnit") = DR("UL_Unit") - DR("NoOfUnitToDate")
-                            ' Unlike the price branch, this branch divides by the rate.
+                            ' Like the price branch, this branch divides by the rate.
                             DR("KIResidualCash") = FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound((DR("KIFractionalUnit") * DR("KIFractionalPrice")) / DR("ExRateSCUC"), _
                                                                                                       DR("StockCurrency"))
                         End If
