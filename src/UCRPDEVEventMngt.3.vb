@@ -430,6 +430,7 @@ Partial Public Class UcRPDEVEventMngt
         Try
             Dim formSetUL As New FormDevEvtNUnderlyingSdf
             formSetUL.ShowDialog()
+            formSetUL.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw

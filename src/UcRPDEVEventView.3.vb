@@ -37,7 +37,7 @@ Partial Public Class UcRPDEVEventView
                 For Each row As DataRow In DT.Rows
                     If row("ParcelID") = ParcelID And row("PeriodNo") = PeriodNo Then
                         row("KIFractionalPrice") = e.Value
-                        row("KIResidualCash") = FendarenServices.UtilityService.CurrencyRound(e.Value * row("KIFractionalUnit") * row("ExRateSCUC"), CStr(row("StockCurrency")))
+                        row("KIResidualCash") = FendarenServices.UtilityService.CurrencyRound((e.Value * row("KIFractionalUnit")) / row("ExRateSCUC"), CStr(row("StockCurrency")))
                     End If
                 Next
             End If
@@ -132,8 +132,9 @@ Partial Public Class UcRPDEVEventView
 
     Private Sub btnSetUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetUL.Click
         Try
-            Dim Proc As New FormDevEvtNUnderlyingSdf
-            Proc.ShowDialog()
+            Using Proc As New FormDevEvtNUnderlyingSdf
+                Proc.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
