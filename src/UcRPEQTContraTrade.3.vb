@@ -42,7 +42,7 @@ Partial Public Class UcRPEQTContraTrade
                 ' result is cleared first.
                 DTContra = Nothing
                 GridTrnContra.DataSource = Nothing
-                iRowIndex = view.GetDataSourceRowIndex(e.RowHandle)
+                iRowIndex = e.RowHandle
 
                 Dim dtCheckChild As New RS_Transaction.DsProGenBo.BoAAAPositionTrnDataTable
                 dtCheckChild = FendarenServices.TransactionService.GetTranByEventID(sSaleID)
