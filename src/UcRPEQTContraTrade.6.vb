@@ -62,7 +62,7 @@ Partial Public Class UcRPEQTContraTrade
                                 Dim precumfee As Decimal
                                 Dim QEventTrxID As String
 
-                                QEventTrxID = GridViewContra.GetRowCellValue(i, "qEventTrxID")
+                                QEventTrxID = Convert.ToString(GridViewContra.GetRowCellValue(i, "qEventTrxID"))
                                 ' Rows without a qEventTrxID are skipped entirely and add nothing
                                 ' to the sale's cost.
                                 If QEventTrxID <> Nothing And QEventTrxID <> "" Then
@@ -113,6 +113,7 @@ Partial Public Class UcRPEQTContraTrade
 
                                         'Populating original BoAAAPositionTrn row to unitsold BoAAAPositionTrn
                                         drNewPosTrn(0).Item("GSTRevCharge") = 0
+                                        drNewPosTrn(0).Item("SCNetProceed") = (Math.Round(drNewPosTrn(0).Item("UnitFaceValue") * drNewPosTrn(0).Item("TranPrice"), 2, MidpointRounding.AwayFromZero) + drNewPosTrn(0).Item("BrokerageFee") + drNewPosTrn(0).Item("ClearingFee") + drNewPosTrn(0).Item("StampDuty") + drNewPosTrn(0).Item("OtherFee") + drNewPosTrn(0).Item("VAT") + drNewPosTrn(0).Item("VATF") + drNewPosTrn(0).Item("SalesTax") + drNewPosTrn(0).Item("TransactionLevy")) * -1
 
                                         ' ExpFlag and GSTExpFlag become 1/0 multipliers. A 0 keeps
                                         ' that group of fees out of expenses and leaves it in
@@ -133,8 +134,8 @@ Partial Public Class UcRPEQTContraTrade
                                         ' whether it is expensed separately.
                                         FeeExpSC = drNewPosTrn(0).Item("BrokerageFee") + drNewPosTrn(0).Item("ClearingFee") + drNewPosTrn(0).Item("StampDuty") + drNewPosTrn(0).Item("OtherFee") + drNewPosTrn(0).Item("VATF") + drNewPosTrn(0).Item("SalesTax") + drNewPosTrn(0).Item("TransactionLevy")
                                         FeeVATSC = drNewPosTrn(0).Item("VAT")
-                                        ' At this point SCNetProceed still holds the value copied
-                                        ' from the grid, so precumfee uses it when the fund
+                                        ' At this point SCNetProceed holds the recalculated
+                                        ' value, so precumfee uses it when the fund
                                         ' currency equals the settlement currency; otherwise it
                                         ' uses the negated TranProceed.
                                         precumfee = IIf(FendarenServices.UtilityService.GetDesc("FundCurrency", "aaAAAFundSdf", "qFundCode", drNewPosTrn(0).Item("qFundCode"), "") = drNewPosTrn(0).Item("SettCurrency"), -1 * drNewPosTrn(0).Item("SCNetProceed"), -1 * drNewPosTrn(0).Item("TranProceed"))
