@@ -199,8 +199,8 @@ Partial Public Class UcRPEQTDealEntryScr
                         CalcExRate.EditValue = fendarenRow("ExchgRateSF")
                         TxtSettCurrency.EditValue = fendarenRow("SettCurrency")
 
-                        ' Only SS rows keep their master ID; every other code clears it.
-                        sSellMasterID = IIf(fendarenRow("qTrnCode") = "SS", fendarenRow("qMasterID"), "")
+                        ' Only SS and SY rows keep their master ID; every other code clears it.
+                        sSellMasterID = IIf(fendarenRow("qTrnCode") = "SS" Or fendarenRow("qTrnCode") = "SY", fendarenRow("qMasterID"), "")
 
                         ' The recursive REMOVE locates the row again from the focused grid row,
                         ' which must still be the deal just loaded.
