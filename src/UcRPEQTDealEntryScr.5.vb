@@ -90,6 +90,7 @@ Partial Public Class UcRPEQTDealEntryScr
             'End Processing
             MessageBox.Show((xCount & " Transaction(s) Uploaded. Please roll EQT Transaction for any backdated transaction(s)."), "Transaction Uploaded", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             ' The exception is rethrown only when the PresentationPolicy asks for it. Otherwise it
             ' is handled there and the screen carries on.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
