@@ -90,8 +90,8 @@ Partial Public Class UcRPEQTDealEntryScr
     ''' </summary>
     Dim dtBoBizDate As Date = FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Dim dtRollCheckDate As Date = FendarenServices.UtilityService.GetCompanySetting("RollCheckDate")
-    Dim g_iRoundDecPoint As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundOption")
-    Dim g_iRoundOpt As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundDecPoint")
+    Dim g_iRoundDecPoint As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundDecPoint")
+    Dim g_iRoundOpt As Integer = FendarenServices.UtilityService.GetCompanySetting("RoundOption")
 
     Private Sub DtpTradeDate_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DtpTradeDate.EditValueChanged
         Dim iFxsource As Integer
