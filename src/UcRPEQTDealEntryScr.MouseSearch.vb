@@ -73,7 +73,7 @@ Partial Public Class UcRPEQTDealEntryScr
             drNew("GSTRevCharge") = dGSTRevCharge
             ' The custodian is always the fund's default custodian; the caller cannot supply one.
             drNew("CustodianCode") = UtilityService.GetDesc("qCPCode", "aaAAAFundSdf", "qFundCode", sFundCode)
-            drNew("CustodianFeeCC") = FendarenServices.SDFCPService.GetCustodianFee(CType(drNew("qFundCode"), String), "", CType(drNew("CustodianCode"), String), sSettlementCycle, GetTrnCode)
+            drNew("CustodianFeeCC") = FendarenServices.SDFCPService.GetCustodianFee(CType(drNew("qFundCode"), String), "", CType(drNew("CustodianCode"), String), sSettlementCycle, sTrnCode)
             drNew("ExchgRateSF") = dExchangeRate
             drNew("SettCurrency") = UtilityService.GetDesc("StockCurrency", "aaAAASecuritySdf", "qStockCode", sStockCode)
             drNew("Status") = "Pending Upload"
@@ -113,7 +113,7 @@ Partial Public Class UcRPEQTDealEntryScr
             End If
 
             Dim sTranCodeNotValid, sStockNotValid, sFundNotValid, sBrokerNotValid, sCodeProductId As String: sTranCodeNotValid = "": sStockNotValid = "": sFundNotValid = "": sBrokerNotValid = "": sCodeProductId = ""
-            Dim oWorkbook As Workbook = New Workbook
+            Using oWorkbook As Workbook = New Workbook
             oWorkbook.LoadDocument(fDialog.FileName, DevExpress.Spreadsheet.DocumentFormat.Xls)
             ' Rows before index 4 are treated as headers and skipped.
             Dim iStartRow As Integer = 4
@@ -223,7 +223,9 @@ Partial Public Class UcRPEQTDealEntryScr
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
                 CType(GridMst.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).BestFitColumns()
             End If
+            End Using
         Catch ex As Exception
+            If TypeOf GridMst.DataSource Is DataTable Then CType(GridMst.DataSource, DataTable).Clear()
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
