@@ -226,14 +226,14 @@ Partial Public Class UcRPEnquiry
                         End If
 
                         If lblPagingPage.InvokeRequired Then
-                            lblPagingPage.Invoke(Sub() lblPagingPage.Text = " of " + ((totalRecords \ 3000) + 1).ToString())
+                            lblPagingPage.Invoke(Sub() lblPagingPage.Text = " of " + (((totalRecords - 1) \ 3000) + 1).ToString())
                         Else
-                            lblPagingPage.Text = " of " + ((totalRecords \ 3000) + 1).ToString()
+                            lblPagingPage.Text = " of " + (((totalRecords - 1) \ 3000) + 1).ToString()
                         End If
 
                         If SpinEditPage.InvokeRequired Then _
-                                            SpinEditPage.Invoke(Sub() SpinEditPage.Properties.MaxValue = ((totalRecords \ 3000) + 1)) _
-                                            Else SpinEditPage.Properties.MaxValue = ((totalRecords \ 3000) + 1)
+                                            SpinEditPage.Invoke(Sub() SpinEditPage.Properties.MaxValue = (((totalRecords - 1) \ 3000) + 1)) _
+                                            Else SpinEditPage.Properties.MaxValue = (((totalRecords - 1) \ 3000) + 1)
 
                     End If
 
@@ -260,22 +260,24 @@ Partial Public Class UcRPEnquiry
             If DsQuery.Tables.Count > 0 Then
 
                 If boolPivotOrGrid Then
-                    PivotGCResult.Fields.Clear()
+                    PivotGCResult.Invoke(Sub() PivotGCResult.Fields.Clear())
                 Else
                     Me.requireInvoke("clear")
                 End If
 
                 If boolPivotOrGrid Then
-                    PivotGCResult.DataSource = DsQuery.Tables(0)
+                    PivotGCResult.Invoke(Sub() PivotGCResult.DataSource = DsQuery.Tables(0))
                 Else
                     Me.requireInvoke("load")
                 End If
 
 
                 If boolPivotOrGrid Then
-                    For i As Integer = 0 To PivotGCResult.Fields.Count - 1
-                        PivotGCResult.Fields(i).Caption = ConvertReportColumnHeader(PivotGCResult.Fields(i).Caption)
-                    Next
+                    PivotGCResult.Invoke(Sub()
+                                             For i As Integer = 0 To PivotGCResult.Fields.Count - 1
+                                                 PivotGCResult.Fields(i).Caption = ConvertReportColumnHeader(PivotGCResult.Fields(i).Caption)
+                                             Next
+                                         End Sub)
                 Else
                     Me.requireInvoke("convert")
                 End If
@@ -382,7 +384,21 @@ Partial Public Class UcRPEnquiry
                 GCGridView.BestFitColumns()
             ElseIf actionStr.Equals("load") Then
                 gridResult.DataSource = DsQuery.Tables(0)
-
+            ElseIf actionStr.Equals("convert") Then
+                If Not chkRawData.Checked Then
+                    For Each clm In GCGridView.Columns
+                        clm.Caption = ConvertReportColumnHeader(clm.FieldName)
+                    Next
+                Else
+                    For Each clm In GCGridView.Columns
+                        clm.Caption = clm.FieldName
+                        Select Case UCase(clm.ColumnType.Name)
+                            Case "DATETIME"
+                                clm.DisplayFormat.FormatType = FormatType.DateTime
+                                clm.DisplayFormat.FormatString = "dd-MMM-yyyy HH:mm:ss"
+                        End Select
+                    Next
+                End If
             End If
 
         End If
