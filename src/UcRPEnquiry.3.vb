@@ -210,8 +210,7 @@ Partial Public Class UcRPEnquiry
                         Next
 
                         ' The new template is built and sent only when a data source has been
-                        ' loaded. Otherwise nothing is written, but the caption still changes
-                        ' below.
+                        ' loaded. Otherwise nothing is written.
                         If EnquiryDataTable.Rows.Count > 0 Then
 
                             Select Case itemType
@@ -254,10 +253,10 @@ Partial Public Class UcRPEnquiry
 
                             RadarPortFolioService.UpdateaaAAASqlEnqSdf(sfdTable)
                             MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            btnSave.Text = MYLanguage.Btn_Modify
                         End If
 
                     End If
-                    btnSave.Text = MYLanguage.Btn_Modify
 
                     CmbTemplate.Visible = True
                     Init()
@@ -267,10 +266,12 @@ Partial Public Class UcRPEnquiry
             End If
 
         Catch ex As ServiceModel.FaultException
-            ' Only a fault whose message mentions the primary key shows a message. Other service
-            ' faults end here with nothing shown.
+            ' Only a fault whose message mentions the primary key shows this message. Other service
+            ' faults go to the presentation policy.
             If ex.Message.Contains("PRIMARY KEY") Then
                 MessageBox.Show(MYLanguage.Str_EnqIDExist, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ElseIf ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
             End If
 
         Catch ex As Exception
@@ -351,15 +352,15 @@ Partial Public Class UcRPEnquiry
                 DTTemplate.Rows.Clear()
                 DTTemplate = RadarPortFolioService.GetaaAAASqlEnqSdfByID(CmbTemplate.EditValue.ToString)
                 grpQueryText.Enabled = True
-                filterString = DTTemplate(0).EnqCondition
-                ' A template counts as a stored-procedure template only when StoreProcParams is
-                ' not DBNull. Any other template is loaded as a plain table or view.
-                If Not IsDBNull(DTTemplate.Rows(0).Item("StoreProcParams")) Then
-                    itemType = "S"
-                Else
-                    itemType = " "
-                End If
                 If DTTemplate.Rows.Count > 0 Then
+                    filterString = DTTemplate(0).EnqCondition
+                    ' A template counts as a stored-procedure template only when StoreProcParams is
+                    ' not DBNull. Any other template is loaded as a plain table or view.
+                    If Not IsDBNull(DTTemplate.Rows(0).Item("StoreProcParams")) Then
+                        itemType = "S"
+                    Else
+                        itemType = " "
+                    End If
                     Select Case itemType
                         Case "S"
                             retreiveParam(True)
@@ -431,6 +432,7 @@ Partial Public Class UcRPEnquiry
             ' The chart option prints through PrintableComponentLink2. Both links use the same
             ' header handler.
             If chkChart.Checked = True Then
+                RemoveHandler PrintableComponentLink2.CreateReportHeaderArea, AddressOf PrintableComponentLink1_CreateReportHeaderArea
                 AddHandler PrintableComponentLink2.CreateReportHeaderArea, AddressOf PrintableComponentLink1_CreateReportHeaderArea
 
                 ' Size index 0, 1, 2 maps to A3, A4, A5. Layout index 0 is landscape and 1 is
@@ -454,6 +456,7 @@ Partial Public Class UcRPEnquiry
                 PrintableComponentLink2.ShowPreview()
 
             Else
+                RemoveHandler PrintableComponentLink1.CreateReportHeaderArea, AddressOf PrintableComponentLink1_CreateReportHeaderArea
                 AddHandler PrintableComponentLink1.CreateReportHeaderArea, AddressOf PrintableComponentLink1_CreateReportHeaderArea
 
                 Select Case cmbSize.SelectedIndex
@@ -501,9 +504,9 @@ Partial Public Class UcRPEnquiry
                 b = CType(dsCompany.Tables(0).Rows(0).Item("CompanyLogo"), Byte())
                 Dim comLogo As Image = Image.FromStream(New MemoryStream(b))
 
-                ' The title box starts 20 units right of the logo's unscaled width. With a
-                ' 200-wide logo it sits at x = 220, y = 20 and is 300×50.
-                newLogoRect = New RectangleF(comLogo.Size.Width + 20, 20, 300, 50)
+                ' The title box starts 20 units right of the logo's scaled width. With a
+                ' 200×100 logo it sits at x = 120, y = 20 and is 300×50.
+                newLogoRect = New RectangleF(Convert.ToSingle(50 / comLogo.Size.Height * comLogo.Size.Width) + 20, 20, 300, 50)
 
                 ' Scales the logo to 50 units high and keeps its aspect ratio. A 200×100 logo
                 ' becomes 100×50. The height expression always comes to 50.
