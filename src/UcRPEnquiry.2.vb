@@ -184,8 +184,8 @@ Partial Public Class UcRPEnquiry
                     Case Else
                         strSql = DTTemplate(0).EnqSelect & strWhere
                         If chkPaging.CheckState = CheckState.Checked Then
-                            strSPName = DTTemplate(0).EnqSelect.Substring(DTTemplate(0).EnqSelect.IndexOf("FROM") + 5)
-                            strFields = DTTemplate(0).EnqSelect.Substring(6, DTTemplate(0).EnqSelect.IndexOf("FROM") - 6)
+                            strSPName = DTTemplate(0).EnqSelect.Substring(DTTemplate(0).EnqSelect.IndexOf("FROM", StringComparison.OrdinalIgnoreCase) + 5)
+                            strFields = DTTemplate(0).EnqSelect.Substring(6, DTTemplate(0).EnqSelect.IndexOf("FROM", StringComparison.OrdinalIgnoreCase) - 6)
                         End If
                 End Select
 

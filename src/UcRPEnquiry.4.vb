@@ -61,7 +61,7 @@ Partial Public Class UcRPEnquiry
                 End If
 
                 ds.Tables.Clear()
-                ds = FendarenServiceRef.FendarenServices.CommonService.RunQuery("Select * " & sSQL.Substring(sSQL.IndexOf("FROM")))
+                ds = FendarenServiceRef.FendarenServices.CommonService.RunQuery("Select * " & sSQL.Substring(sSQL.IndexOf("FROM", StringComparison.OrdinalIgnoreCase)))
                 For Each Kolom As DataColumn In ds.Tables(0).Columns
                     If Kolom.DataType Is GetType(Int16) Then Kolom.DataType = GetType(Int32) 'ITCB32275 Mcodes Int16, Grid integer kabul etmiyor
                 Next
