@@ -20,13 +20,13 @@ Partial Public Class UcRPEnquiry
         Dim lstQuery As New ArrayList
         Dim intOsquareContain As Integer
 
-        If strQueryMain.Contains("And") Then
-            lstQuery.AddRange(strQueryMain.Split(New String() {"And"}, StringSplitOptions.None))
+        If strQueryMain.Contains(" And ") Then
+            lstQuery.AddRange(strQueryMain.Split(New String() {" And "}, StringSplitOptions.None))
             For intCount As Integer = 1 To (lstQuery.Count - 1)
                 lstQuery.Item(intCount) = " And " + lstQuery.Item(intCount)
             Next
-        ElseIf strQueryMain.Contains("Or") Then
-            lstQuery.AddRange(strQueryMain.Split(New String() {"Or"}, StringSplitOptions.None))
+        ElseIf strQueryMain.Contains(" Or ") Then
+            lstQuery.AddRange(strQueryMain.Split(New String() {" Or "}, StringSplitOptions.None))
             For intCount As Integer = 1 To (lstQuery.Count - 1)
                 lstQuery.Item(intCount) = " Or " + lstQuery.Item(intCount)
             Next
