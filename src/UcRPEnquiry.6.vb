@@ -58,7 +58,7 @@ Partial Public Class UcRPEnquiry
                 End If
             Else
                 If boolPivotOrGrid Then
-                    PivotGCResult.DataSource = newTable
+                    PivotGCResult.Invoke(New MethodInvoker(Sub() PivotGCResult.DataSource = newTable))
                 Else
                     requireInvoke("load", newTable)
                 End If
@@ -69,7 +69,7 @@ Partial Public Class UcRPEnquiry
     Private Sub getStoreProcedureSchema(Optional ByVal v_sSelectQuery As String = Nothing)
         Try
             If boolPivotOrGrid Then
-                PivotGCResult.Fields.Clear()
+                PivotGCResult.Invoke(New MethodInvoker(Sub() PivotGCResult.Fields.Clear()))
             Else
                 requireInvoke("clear", Nothing)
             End If
@@ -78,15 +78,15 @@ Partial Public Class UcRPEnquiry
             ' index 1 is chosen. Otherwise the procedure runs again.
             If boolSPSchema = True And CmbSelectType.SelectedIndex = 1 Then
                 Dim FilterView As DataView = DsQuery.Tables(0).DefaultView
-                If v_sSelectQuery <> Nothing Then FilterView.RowFilter = v_sSelectQuery
+                If v_sSelectQuery <> Nothing Then FilterView.RowFilter = v_sSelectQuery Else FilterView.RowFilter = ""
                 Dim newTable As DataTable = FilterView.ToTable
                 For i As Integer = 0 To DTFields.Rows.Count - 1
                     If Not CBool(DTFields(i)("Show")) Then
-                        newTable.Columns.Remove(DTFields(i)("COLUMN_NAME").ToString)
+                        newTable.Columns.Remove(DsQuery.Tables(0).Columns(i).ColumnName)
                     End If
                 Next
                 If boolPivotOrGrid Then
-                    PivotGCResult.DataSource = newTable
+                    PivotGCResult.Invoke(New MethodInvoker(Sub() PivotGCResult.DataSource = newTable))
                 Else
                     requireInvoke("load", newTable)
                 End If
@@ -113,7 +113,7 @@ Partial Public Class UcRPEnquiry
                 ElseIf DsQuery.Tables.Count < 1 Then
                     Exit Sub
                 ElseIf boolPivotOrGrid Then
-                    PivotGCResult.DataSource = DsQuery.Tables(0)
+                    PivotGCResult.Invoke(New MethodInvoker(Sub() PivotGCResult.DataSource = DsQuery.Tables(0)))
                 Else
                     requireInvoke("load", Nothing)
                 End If
@@ -127,28 +127,31 @@ Partial Public Class UcRPEnquiry
             End If
 
             If boolPivotOrGrid Then
-                PivotGCResult.RetrieveFields(DevExpress.XtraPivotGrid.PivotArea.RowArea, True)
+                PivotGCResult.Invoke(New MethodInvoker(Sub() PivotGCResult.RetrieveFields(DevExpress.XtraPivotGrid.PivotArea.RowArea, True)))
             Else
                 requireInvoke("best", Nothing)
             End If
 
             If boolPivotOrGrid Then
-                For i As Integer = 0 To PivotGCResult.Fields.Count - 1
-                    PivotGCResult.Fields.Item(i).Caption = ModClientUtility.ConvertReportColumnHeader(PivotGCResult.Fields.Item(i).Caption)
-                Next
+                PivotGCResult.Invoke(New MethodInvoker(Sub()
+                                                           For i As Integer = 0 To PivotGCResult.Fields.Count - 1
+                                                               PivotGCResult.Fields.Item(i).Caption = ModClientUtility.ConvertReportColumnHeader(PivotGCResult.Fields.Item(i).Caption)
+                                                           Next
+                                                       End Sub))
             Else
                 requireInvoke("convert", Nothing)
             End If
 
             If Thread.CurrentThread.ManagedThreadId = mainThreadId AndAlso Not itemType.Equals("S") Then
-                For Each col As DataColumn In DsQuery.Tables(0).Columns
+                Dim tempTable As DataTable = DsQuery.Tables(0).Clone
+                For Each col As DataColumn In tempTable.Columns
                     If col.DataType Is GetType(System.Int16) Then
                         col.DataType = GetType(System.Int32)
                     End If
                 Next
 
                 GridView1.Columns.Clear()
-                tempGrid.DataSource = DsQuery.Tables(0).Clone
+                tempGrid.DataSource = tempTable
 
                 For Each col In GridView1.Columns
                     col.Caption = col.FieldName
