@@ -263,8 +263,8 @@ Public Class UcRPExeCorpEvt
     End Sub
 
     Private Sub btnBatchUpload_Click(sender As Object, e As EventArgs) Handles btnBatchUpload.Click
-        ' Created before Try so the Catch block can still close and release oXL.
-        Dim oXL As Excel.Application = New Excel.Application()
+        ' Declared before Try so the Catch block can still close and release oXL.
+        Dim oXL As Excel.Application = Nothing
         Try
             Dim strSheetName As String
             Dim oDlg As New OpenFileDialog
@@ -450,9 +450,11 @@ Public Class UcRPExeCorpEvt
             ' The policy result is ignored here. Excel is always closed and the error is not
             ' rethrown.
             ExceptionPolicy.HandleException(Ex, "PresentationPolicy")
-            oXL.Workbooks.Close()
-            oXL.Quit()
-            releaseObject(oXL)
+            If oXL IsNot Nothing Then
+                oXL.Workbooks.Close()
+                oXL.Quit()
+                releaseObject(oXL)
+            End If
 
             Exit Sub
         End Try
@@ -579,12 +581,18 @@ Public Class UcRPExeCorpEvt
                         releaseObject(oXL)
 
                         MessageBox.Show("Your File Is successfully saved " & strFile)
+                    Else
+                        oXL.Quit()
+                        releaseObject(oXL)
                     End If
                 End With
             End Using
 
         Catch Ex As Exception
             MsgBox(Ex.Message, MsgBoxStyle.Critical)
+            oXL.DisplayAlerts = False
+            oXL.Workbooks.Close()
+            oXL.Quit()
             releaseObject(oXL)
 
             Exit Sub
