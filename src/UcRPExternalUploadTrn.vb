@@ -185,10 +185,13 @@ Public Class UcRPExternalUploadTrn
     ''' remarks, U exclude cost).
     ''' </summary>
     Private Sub BtnGenUploadFile_Click(sender As Object, e As EventArgs) Handles BtnGenUploadFile.Click
+        Dim excelApp As Object = Nothing
+        Dim workB As Object = Nothing
+        Dim workS As Object = Nothing
         Try
-            Dim excelApp = CreateObject("Excel.Application")
-            Dim workB = excelApp.Workbooks.Add()
-            Dim workS = workB.Worksheets(1)
+            excelApp = CreateObject("Excel.Application")
+            workB = excelApp.Workbooks.Add()
+            workS = workB.Worksheets(1)
 
             With workS
                 .Cells(1, 1).Value = "Trade Date"
@@ -221,19 +224,20 @@ Public Class UcRPExternalUploadTrn
                 sF = New SaveFileDialog()
                 sF.Filter = "Excel SpreadSheet (*.xlsx)|*.xlsx"
                 sF.FileName = "UTF Batch Upload File"
-                sF.ShowDialog()
-                If sF.FileName <> "" Then
+                If sF.ShowDialog() = DialogResult.OK AndAlso sF.FileName <> "" Then
                     workB.SaveAs(sF.FileName)
-                    excelApp.Quit()
-                    ReleaseComObject(workS)
-                    ReleaseComObject(workB)
-                    ReleaseComObject(excelApp)
                     MsgBox("Upload file template created successfully.", vbInformation)
                 End If
             End With
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        Finally
+            If workB IsNot Nothing Then workB.Close(False)
+            If excelApp IsNot Nothing Then excelApp.Quit()
+            If workS IsNot Nothing Then ReleaseComObject(workS)
+            If workB IsNot Nothing Then ReleaseComObject(workB)
+            If excelApp IsNot Nothing Then ReleaseComObject(excelApp)
         End Try
     End Sub
 
@@ -284,6 +288,8 @@ Public Class UcRPExternalUploadTrn
             gvUploadedTrn.RefreshData()
             gvUploadedTrn.BestFitColumns()
             gcUploaded.DataSource = dtUploadAcc
+            m_bCashCheckPassed = False
+            BtnSave.Enabled = False
 
             Dim bValidated As Boolean = True
             Dim iCount As Integer = 0
@@ -305,6 +311,7 @@ Public Class UcRPExternalUploadTrn
                 ' can still be found at the end to kill it.
                 handle = New IntPtr(egXlApp.Parent.Hwnd)
 
+                Try
                 egXlApp.Workbooks.Open(sPath)
                 ' The sheet must be named "Sheet1"; any other name throws and ends the preview.
                 egXlApp.Sheets("Sheet1").Activate()
@@ -562,6 +569,7 @@ Public Class UcRPExternalUploadTrn
                 ' Quit alone can leave EXCEL.EXE running while COM references are still alive. The
                 ' collect releases those references, then the process found from the saved handle
                 ' is killed.
+                Finally
                 egXlApp.Workbooks.Close()
                 egXlApp.Quit()
 
@@ -570,6 +578,7 @@ Public Class UcRPExternalUploadTrn
 
                 GetWindowThreadProcessId(handle, process_id)
                 Process.GetProcessById(process_id).Kill()
+                End Try
 
             Else
                 MsgBox("File not exist!", vbCritical)
