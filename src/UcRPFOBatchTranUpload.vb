@@ -166,6 +166,8 @@ Public Class UcRPFOBatchTranUpload
             GC.WaitForPendingFinalizers()
             GetWindowThreadProcessId(wHandle, ProcessId)
             Process.GetProcessById(ProcessId).Kill()
+            ' Excel is gone now, so an error from here on leaves it alone in the Catch.
+            xlApp = Nothing
 
 
             ' Only a file where every row passed reaches the temp table and the limit check.
@@ -216,19 +218,22 @@ Public Class UcRPFOBatchTranUpload
 
             End If
         Catch ex As Exception
-            ' Excel is closed and its process killed before the error is rethrown, so the process
-            ' does not outlive the failure.
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            ' Excel, while still open, is closed and its process killed before the error is
+            ' handled, so the process does not outlive the failure.
+            If xlApp IsNot Nothing Then
                 Dim wHandleErr As IntPtr = IntPtr.Zero
                 wHandleErr = New IntPtr(xlApp.Parent.Hwnd)
                 xlApp.Workbooks.Close()
                 xlApp.Quit()
+                xlApp = Nothing
 
                 GC.Collect()
                 GC.WaitForPendingFinalizers()
                 Dim errProcessID As Integer
                 GetWindowThreadProcessId(wHandleErr, errProcessID)
                 Process.GetProcessById(errProcessID).Kill()
+            End If
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             Else : Exit Sub
             End If
@@ -441,14 +446,15 @@ Public Class UcRPFOBatchTranUpload
                         FoEqtPositionTrnDetail_Upload_Row.KeyInDate = UtilityService.g_dtSysNow()
                         FoEqtPositionTrnDetail_Upload_Row.KeyInBy = SecurityManager.CurrentUser.U_ID
                         FilteredDT.Rows.Add(FoEqtPositionTrnDetail_Upload_Row)
-                        ' The grid row is marked when its record is built, before the single save
-                        ' call below.
-                        dtBatchTran(iRow).Item("Uploaded") = "Uploaded"
+                        ' The grid row is marked only after the single save call below returns.
                         i += 1
                     End If
                 Next
                 ' All built rows go to the server in one call.
                 RadarStockService.UpdateFoEqtPositionTrn(FilteredDT)
+                For iRow As Integer = 0 To dtBatchTran.Rows.Count - 1
+                    If dtBatchTran(iRow).Item("Uploaded") = "Pending" Then dtBatchTran(iRow).Item("Uploaded") = "Uploaded"
+                Next
                 MessageBox.Show(i & " Transaction Successfully Uploaded.", "Uploaded", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
