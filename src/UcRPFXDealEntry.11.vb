@@ -102,7 +102,13 @@ Partial Public Class UcRPFXDealEntry
             ' Fills processId with the id of the process owning the Excel window, so that process
             ' is killed even after Quit.
             GetWindowThreadProcessId(hwnd, processId)
-            System.Diagnostics.Process.GetProcessById(processId).Kill()
+            If processId <> 0 Then
+                Try
+                    System.Diagnostics.Process.GetProcessById(processId).Kill()
+                Catch exKill As ArgumentException
+                Catch exKill As InvalidOperationException
+                End Try
+            End If
 
             ' Rethrows after cleanup so the caller still sees the failure.
             Throw
@@ -116,10 +122,11 @@ Partial Public Class UcRPFXDealEntry
 
         Try
 
-            Dim c As New FormFRXListing
+            Using c As New FormFRXListing
 
-            c.SetReversalFlag(True)
-            c.ShowDialog()
+                c.SetReversalFlag(True)
+                c.ShowDialog()
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then
