@@ -197,8 +197,9 @@ Partial Public Class UcRPFXDealEntry
             ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
                 Select Case UCase(sender.Name)
                     Case "CMBCURRPAIR"
-                        Dim frmCurrPair As New FormCurrencyPairSdf
-                        frmCurrPair.ShowDialog()
+                        Using frmCurrPair As New FormCurrencyPairSdf
+                            frmCurrPair.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
