@@ -98,7 +98,7 @@ Partial Public Class UcRPFXDealEntry
                                     row("WSProfit") = ws
                                 End If
                             Else
-                                If view.GetRowCellValue(e.RowHandle, "SellAmt") <> 0 Then
+                                If view.GetRowCellValue(e.RowHandle, "SellAmt") <> 0 And rate <> 0 Then
                                     If cmbCurr1.Text = str Then
                                         ' Derived buy amounts are always rounded to two decimals,
                                         ' away from zero, whatever the currency, while sell
@@ -114,8 +114,8 @@ Partial Public Class UcRPFXDealEntry
                                         row("WSProfit") = ws
                                     End If
                                 Else
-                                    ' A new rate with no sell amount to work from leaves no
-                                    ' profit, so the profit is reset to zero.
+                                    ' A new rate with no sell amount to work from, or a zero
+                                    ' rate, leaves no profit, so the profit is reset to zero.
                                     view.SetRowCellValue(e.RowHandle, "WSProfit", 0)
                                 End If
                             End If
@@ -202,9 +202,9 @@ Partial Public Class UcRPFXDealEntry
 
             If e.Column.FieldName = "BuyAmt" Then
                 If bImport Then
-                    ' e.Value and the BuyAmt cell hold the same value here. A rate of zero passes
-                    ' the check and yields a zero sell amount.
-                    If e.Value <> 0 And view.GetRowCellValue(e.RowHandle, "BuyAmt") <> 0 And rate >= 0 Then
+                    ' e.Value and the BuyAmt cell hold the same value here. A rate of zero fails
+                    ' the check and leaves the sell amount as it is.
+                    If e.Value <> 0 And view.GetRowCellValue(e.RowHandle, "BuyAmt") <> 0 And rate > 0 Then
                         If cp.Length = 0 Then
                             MessageBox.Show(MYLanguage.Stc_CurrencyPair, MYLanguage.Stt_CurrencyPair, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Else
@@ -296,7 +296,7 @@ Partial Public Class UcRPFXDealEntry
         If bWSFlag Then
             If e.Column.FieldName = "WSProfit" Then
                 If e.CellValue < 0 Then
-                    e.Appearance.Font = New Font(GridView1.Appearance.Row.Font, FontStyle.Bold)
+                    e.Appearance.Font = e.Cache.GetFont(GridView1.Appearance.Row.Font, FontStyle.Bold)
                     e.Appearance.ForeColor = Color.Red
                     e.Appearance.BackColor = Color.LightSalmon
                 End If

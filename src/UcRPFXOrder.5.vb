@@ -257,7 +257,7 @@ Partial Public Class UcRPFXOrder
         If bWSFlag = True Then
             If e.Column.FieldName = "WSProfit" Then
                 If e.CellValue < 0 Then
-                    e.Appearance.Font = New Font(GridView1.Appearance.Row.Font, FontStyle.Bold)
+                    e.Appearance.Font = e.Cache.GetFont(GridView1.Appearance.Row.Font, FontStyle.Bold)
                     e.Appearance.ForeColor = Color.Red
                     e.Appearance.BackColor = Color.LightSalmon
                 End If

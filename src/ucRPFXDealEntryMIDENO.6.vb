@@ -46,7 +46,7 @@ Partial Public Class UcRPFXDealEntryMIDENO
         End If
 
         If e.Column.FieldName = "WSProfit" AndAlso e.CellValue < 0 Then
-            e.Appearance.Font = New Font(GridView1.Appearance.Row.Font, FontStyle.Bold)
+            e.Appearance.Font = e.Cache.GetFont(GridView1.Appearance.Row.Font, FontStyle.Bold)
             e.Appearance.ForeColor = Color.Red
             e.Appearance.BackColor = Color.LightSalmon
         End If

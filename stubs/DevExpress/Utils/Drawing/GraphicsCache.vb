@@ -16,6 +16,19 @@ Namespace DevExpress.Utils.Drawing
             Return New Drawing2D.LinearGradientBrush(rect, color1, color2, mode)
         End Function
 
+        Private Shared ReadOnly fonts As New Dictionary(Of Tuple(Of Font, FontStyle), Font)
+
+        ' One font per base font and style, made once and handed out on every later paint.
+        Public Function GetFont(font As Font, style As FontStyle) As Font
+            Dim key As Tuple(Of Font, FontStyle) = Tuple.Create(font, style)
+            Dim result As Font = Nothing
+            If Not fonts.TryGetValue(key, result) Then
+                result = New Font(font, style)
+                fonts(key) = result
+            End If
+            Return result
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
