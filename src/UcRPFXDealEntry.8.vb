@@ -402,20 +402,6 @@ Partial Public Class UcRPFXDealEntry
                         drFO.KeyInBy = SecurityManager.CurrentUser.U_ID
 
 
-                        ' The instruction is set to DONE before the order row is saved. If the
-                        ' save below throws, the instruction stays DONE. The lookup must return at
-                        ' least one row, because Item(0) is read.
-                        If .GetRowCellValue(iCount, "qInstructionID") <> "" Then
-                            Dim dtoInsKey As New RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnDataTable
-                            Dim droInsKey As RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnRow = dtoInsKey.NewFoAAAInstructionTrnRow
-
-
-                            dtoInsKey = FendarenServices.RadarPortFolioService.GetFoAAAInstructionTrnByID(.GetRowCellValue(iCount, "qInstructionID"))
-
-                            dtoInsKey.Item(0).Status = "DONE"
-                            FendarenServices.RadarPortFolioService.UpdateFoAAAInstructionTrn(dtoInsKey)
-                        End If
-
                         Dim sEmailAddress As String
                         Dim sEmailSubject As String
 
@@ -435,6 +421,19 @@ Partial Public Class UcRPFXDealEntry
                             PlacementDT.AddFoCurOrderTrnRow(drFO)
                         End If
                         FendarenServices.RadarDerivativeService.UpdateFoCurOrdTrn(PlacementDT)
+
+                        ' The instruction is set to DONE only after the order row is saved. The
+                        ' lookup must return at least one row, because Item(0) is read.
+                        If .GetRowCellValue(iCount, "qInstructionID") <> "" Then
+                            Dim dtoInsKey As New RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnDataTable
+                            Dim droInsKey As RS_RadarPortFolio.DsProGenFo.FoAAAInstructionTrnRow = dtoInsKey.NewFoAAAInstructionTrnRow
+
+
+                            dtoInsKey = FendarenServices.RadarPortFolioService.GetFoAAAInstructionTrnByID(.GetRowCellValue(iCount, "qInstructionID"))
+
+                            dtoInsKey.Item(0).Status = "DONE"
+                            FendarenServices.RadarPortFolioService.UpdateFoAAAInstructionTrn(dtoInsKey)
+                        End If
                     End With
                 Next
                 MessageBox.Show(MYLanguage.Str_RecordSaved, MYLanguage.Str_Successful, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -500,18 +499,20 @@ Partial Public Class UcRPFXDealEntry
 
     End Function
     ''' <summary>
-    ''' This sums the retail column over all grid rows and stores the sum in dTotalAmt. The test is
-    ''' exact Double equality. Example: rows of 400 and 600 pass against 1000, but 333.33 three
-    ''' times fails against 999.99 if the sum rounds differently.
+    ''' This sums the retail column over all grid rows and stores the sum in dTotalAmt. The sum is
+    ''' taken in Decimal and compared exactly. Example: rows of 400 and 600 pass against 1000, and
+    ''' 333.33 three times passes against 999.99.
     ''' </summary>
     Private Function CheckTotalAmt() As Boolean
 
         CheckTotalAmt = False
         dTotalAmt = 0
+        Dim dSum As Decimal = 0
         For iCount = 0 To GridView1.RowCount - 1
-            dTotalAmt += GridView1.GetRowCellValue(iCount, GcRetailAmt)
+            dSum += Convert.ToDecimal(GridView1.GetRowCellValue(iCount, GcRetailAmt))
         Next
-        If dTotalAmt = CalcWSAmt1.Value Then
+        dTotalAmt = dSum
+        If dSum = Convert.ToDecimal(CalcWSAmt1.Value) Then
             CheckTotalAmt = True
         End If
 
