@@ -34,11 +34,17 @@ Partial Public Class UcRPFXDealEntry
                     ' group: T (posted) and C (cancelled) are refused below.
                     If Trim(dt(0).Uploaded) <> "T" And Trim(dt(0).Uploaded) <> "C" Then
                         dtpTradeDate.EditValue = dt(0).TradeDate
-                        dtpSpotDate.EditValue = dt(0).SettleDate
-                        ' sSettleType is still empty here, so the settle type combo is blanked and
-                        ' locked.
+                        ' The settle type is worked out from the trade and settle dates, as for
+                        ' instructions, and the combo is locked. The deal's own settle date is
+                        ' set after it, so the date the settle type works out does not replace it.
+                        If getWorkDayDiff(dt(0).TradeDate, dt(0).SettleDate) >= 2 Then
+                            sSettleType = StrCmdSPOT
+                        Else
+                            sSettleType = StrCmdTOM
+                        End If
                         cmbSettleType.EditValue = sSettleType
                         cmbSettleType.Properties.ReadOnly = True
+                        dtpSpotDate.EditValue = dt(0).SettleDate
 
                         cmbCurrPair.SetMyValue(dt(0).CurrencyPair)
 
@@ -317,9 +323,15 @@ Partial Public Class UcRPFXDealEntry
 
                 'Output result
                 If bSameCurrency Then
+                    ' Every instruction's status is tested, so any non-PENDING row stops the
+                    ' load before any grid row is added.
                     For n = 0 To dtFXInstruction.Rows.Count - 1
-                        ' Only the first instruction's status is tested, so a non-PENDING first
-                        ' row stops the load before any grid row is added.
+                        If dtFXInstruction(n).Status <> "PENDING" Then
+                            MessageBox.Show("Status must be PENDING", MYLanguage.Hdr_Validation, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            Exit Sub
+                        End If
+                    Next
+                    For n = 0 To dtFXInstruction.Rows.Count - 1
                         If dtFXInstruction(0).Status <> "PENDING" Then
                             MessageBox.Show("Status must be PENDING", MYLanguage.Hdr_Validation, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
@@ -502,7 +514,9 @@ Partial Public Class UcRPFXDealEntry
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Try
-            gcFxTrn.DataSource.Clear()
+            If gcFxTrn.DataSource IsNot Nothing Then
+                gcFxTrn.DataSource.Clear()
+            End If
             Init()
             RemoveControlError()
             MessageBox.Show(strScreenCleared, hdrDone, MessageBoxButtons.OK, MessageBoxIcon.Information)
