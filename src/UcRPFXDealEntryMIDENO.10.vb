@@ -262,7 +262,7 @@ Partial Public Class UcRPFXDealEntryMIDENO
 
                 If bInValid Then
                     For i As Integer = 0 To dtFOInstruction.Rows.Count - 1
-                        If dtFOInstruction(0).Status <> "PENDING" Then
+                        If dtFOInstruction.Select("Status <> 'PENDING'").Length > 0 Then
                             MessageBox.Show("Status must be PENDING", MYLanguage.Hdr_Validation, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
@@ -291,7 +291,7 @@ Partial Public Class UcRPFXDealEntryMIDENO
                         ' When settlement is in the buy currency, the amounts are swapped. BuyAmt
                         ' takes the sell retail amount.
                         If dtFOInstruction(0).FX_SettCurrency = dtFOInstruction(0).FX_BuyCur Then
-                            cmbTranType1.Text = StrCmdTranTypeBuy
+                            cmbTranType1.Text = StrCmdTranTypeSell
 
                             cmbCurr1.EditValue = dtFOInstruction(0).FX_SellCur
                             cmbCurr2.EditValue = dtFOInstruction(0).FX_BuyCur
@@ -300,7 +300,7 @@ Partial Public Class UcRPFXDealEntryMIDENO
                             dr.Item("SellAmt") = dtFOInstruction(i).FX_BuyRetailAmt
 
                         Else
-                            cmbTranType1.EditValue = StrCmdTranTypeSell
+                            cmbTranType1.EditValue = StrCmdTranTypeBuy
 
                             cmbCurr1.EditValue = dtFOInstruction(0).FX_BuyCur
                             cmbCurr2.EditValue = dtFOInstruction(0).FX_SellCur
