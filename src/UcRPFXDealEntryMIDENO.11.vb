@@ -221,7 +221,9 @@ Partial Public Class UcRPFXDealEntryMIDENO
             ' Total2 500 gives 80, which fails.
             If (dTotal1 / dTotal2 * 100 >= 80) Then
                 r_sMsg = v_sFundCode & "Current % of FEA Limit (Non-Discretionary): " & (dTotal1 / dTotal2 * 100)
-                XtraMessageBox.Show(r_sMsg, "Alert", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If b_ShowErrorMsg Then
+                    XtraMessageBox.Show(r_sMsg, "Alert", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
                 Return False
             End If
         ElseIf sAccType = "Disc" Then
@@ -229,7 +231,9 @@ Partial Public Class UcRPFXDealEntryMIDENO
             ' of 100 fails.
             If (dTotal1 / dTotal2 * 100 >= 45) Then
                 r_sMsg = v_sFundCode & "Current % of FEA Limit (Discretionary): " & (dTotal1 / dTotal2 * 100)
-                XtraMessageBox.Show(r_sMsg, "Alert", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If b_ShowErrorMsg Then
+                    XtraMessageBox.Show(r_sMsg, "Alert", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
                 Return False
             End If
         End If
