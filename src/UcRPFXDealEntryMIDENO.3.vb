@@ -166,8 +166,9 @@ Partial Public Class UcRPFXDealEntryMIDENO
             ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
                 Select Case UCase(sender.Name)
                     Case "CMBCURRPAIR"
-                        Dim frmCurPair As New FormCurrencyPairSdf
-                        frmCurPair.ShowDialog()
+                        Using frmCurPair As New FormCurrencyPairSdf
+                            frmCurPair.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
