@@ -172,6 +172,7 @@ Partial Public Class UcRPFXDealEntryMIDENO
                         For iRow As Integer = 0 To GridView1.RowCount - 1
                             With GridView1
                                 If .GetRowCellValue(iRow, "BuyAmt") <> 0 Then
+                                    DblSell = 0 : DblAdvisorAmt = 0
                                     If cmbCurr1.Text = StrCcy1 Then
                                         If .GetRowCellValue(iRow, "ExchgRateRetail") > 0 Then
                                             ' BuyAmt 1000 at retail rate 1.35 gives SellAmt
