@@ -79,7 +79,7 @@ Partial Public Class UcRPFXDealEntryMIDENO
                                     dr("AdvisorAmt") = _advisoramt 'For FX & Equity PMS, Advisor Amount Equivalent 
                                     dr("WSProfit") = _wsprofit
                                 Else
-                                    If view.GetRowCellValue(e.RowHandle, "SellAmt") <> 0 Then
+                                    If e.Value <> 0 And view.GetRowCellValue(e.RowHandle, "SellAmt") <> 0 Then
                                         If cmbCurr1.Text = _BuyCurr Then
                                             ' BuyAmt is always rounded to 2 decimals, while sell
                                             ' and advisor amounts go through CurrencyRound with
