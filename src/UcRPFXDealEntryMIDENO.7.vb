@@ -51,19 +51,6 @@ Partial Public Class UcRPFXDealEntryMIDENO
                         Exit For
                     End If
                 Next
-                If bLoadGrid Then
-                    ' A reissue always starts a new group, even if txtGroupID already held one.
-                    sGroupID = FendarenServiceRef.FendarenServices.UtilityService.GetFendarenRunNo("FRG")
-                    ' Every grid row is marked, covering legs included. Item(0) is taken as the
-                    ' record for each qCurTrnID.
-                    For i As Integer = 0 To .RowCount - 1
-                        PlacementDT = New FoCurOrderTrnDataTable
-                        PlacementDT = FendarenServiceRef.FendarenServices.RadarDerivativeService.GetFoCurOrdTrnByCurOrdID(CStr(.GetRowCellValue(i, "qCurTrnID")))
-                        FxRow = PlacementDT.Item(0)
-                        FxRow.Uploaded = "C"
-                        FendarenServiceRef.FendarenServices.RadarDerivativeService.UpdateFoCurOrdTrn(PlacementDT)
-                    Next
-                End If
             End With
             'check if EOD done
             Dim bDataEntry As Boolean
@@ -91,6 +78,23 @@ Partial Public Class UcRPFXDealEntryMIDENO
             ' client rows give i = 0..4, with i = 3 and i = 4 as the legs.
             Dim iLoopCount As Integer
             With GridView1
+                If bLoadGrid Then
+                    ' A reissue always starts a new group, even if txtGroupID already held one.
+                    sGroupID = FendarenServiceRef.FendarenServices.UtilityService.GetFendarenRunNo("FRG")
+                    ' Every saved grid row is marked, covering legs included. Item(0) is taken as the
+                    ' record for each qCurTrnID.
+                    For i As Integer = 0 To .RowCount - 1
+                        If Not IsDBNull(.GetRowCellValue(i, "qCurTrnID")) AndAlso CStr(.GetRowCellValue(i, "qCurTrnID")) <> "" Then
+                            PlacementDT = New FoCurOrderTrnDataTable
+                            PlacementDT = FendarenServiceRef.FendarenServices.RadarDerivativeService.GetFoCurOrdTrnByCurOrdID(CStr(.GetRowCellValue(i, "qCurTrnID")))
+                            If PlacementDT.Rows.Count > 0 Then
+                                FxRow = PlacementDT.Item(0)
+                                FxRow.Uploaded = "C"
+                                FendarenServiceRef.FendarenServices.RadarDerivativeService.UpdateFoCurOrdTrn(PlacementDT)
+                            End If
+                        End If
+                    Next
+                End If
                 If .GetRowCellValue(.RowCount - 1, "qFundCode") = sGlobalFundCode Then
                     iLoopCount = .RowCount - 1
                 Else
