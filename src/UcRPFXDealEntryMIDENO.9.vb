@@ -70,12 +70,9 @@ Partial Public Class UcRPFXDealEntryMIDENO
                                                 Dim DdtpTradeDate As Date = CDate(dtpTradeDate.EditValue)
                                                 Dim DSellAmt As Double = DTFXDeal.AsEnumerable(i).Item("SellAmt")
                                                 Dim sErrMsg As String = ""
-                                                If Not CheckFEALimit(DsFEA, DdtpTradeDate, DSellAmt, sErrMsg, True) Then
-                                                    ' Leaving here keeps the remaining funds from being
-                                                    ' filled, skips the rebind below and also skips the
-                                                    ' cash balance message at the end.
-                                                    Exit Sub
-                                                End If
+                                                ' The limit alert is a warning: the fund keeps its
+                                                ' amounts and the loop goes on to fill the remaining funds.
+                                                CheckFEALimit(DsFEA, DdtpTradeDate, DSellAmt, sErrMsg, True)
                                             End If
                                         End If
 
@@ -96,9 +93,7 @@ Partial Public Class UcRPFXDealEntryMIDENO
                                                 Dim DdtpTradeDate As Date = CDate(dtpTradeDate.EditValue)
                                                 Dim DBuyAmt As Double = DTFXDeal.AsEnumerable(i).Item("BuyAmt")
                                                 Dim sErrMsg As String = ""
-                                                If Not CheckFEALimit(DsFEA, DdtpTradeDate, DBuyAmt, sErrMsg, True) Then
-                                                    Exit Sub
-                                                End If
+                                                CheckFEALimit(DsFEA, DdtpTradeDate, DBuyAmt, sErrMsg, True)
                                             End If
                                         End If
                                     Next
