@@ -528,7 +528,7 @@ Partial Class UcRPFXForward
         Me.rgTransaction.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgTransaction.Properties.Appearance.Options.UseBackColor = True
         Me.rgTransaction.Properties.Columns = 2
-        Me.rgTransaction.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Buy"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Sell")})
+        Me.rgTransaction.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Buy"), New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Sell")})
         Me.rgTransaction.Size = New System.Drawing.Size(609, 33)
         Me.rgTransaction.TabIndex = 5
         '
