@@ -22,8 +22,8 @@ Public Class UcRPFXForward
     Dim sGlobalCurrency As String = FendarenServices.UtilityService.GetCompanySetting("GlobalCurrency")
     Dim sPaymentEntityType As Object = FendarenServices.UtilityService.GetCompanySetting("PaymentEntity")
     ''' <summary>
-    ''' Holds the order row built by the last save; it is cleared at the start of each save with the
-    ''' box checked.
+    ''' Holds the order row built by the last save until it is uploaded; it is cleared at the start
+    ''' of each save with the box checked and after each upload.
     ''' </summary>
     Dim PlacementDT As New RS_RadarDerivative.DsProDevFo.FoCurOrderTrnDataTable
     Dim DTGrid As DataTable
@@ -472,6 +472,7 @@ Public Class UcRPFXForward
 
             ' Modal; the form is reset only after the dialog closes.
             FrmCshOrder.ShowDialog()
+            FrmCshOrder.Dispose()
             If DTGrid.Rows.Count = 0 Then
                 Cursor = Cursors.Default
                 Call Init()
@@ -486,6 +487,10 @@ Public Class UcRPFXForward
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             If chkSaveToOrder.Checked = True Then
+                If Not ValidateEntry() Then
+                    MsgBox(strValidationFail, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, strMsgHdrDataValidationFail)
+                    Exit Sub
+                End If
                 ' PlacementDT is a shared field; clearing it keeps each save to the single row
                 ' built below.
                 PlacementDT.Rows.Clear()
@@ -558,6 +563,7 @@ Public Class UcRPFXForward
             ' With no rows nothing is sent, no message appears and the form is not reset.
             If PlacementDT.Rows.Count > 0 Then
                 FendarenServices.RadarDerivativeService.SaveFoCurrencyOrderTrn(PlacementDT)
+                PlacementDT.Rows.Clear()
                 MessageBox.Show(MYLanguage.Str_RecordSaved, MYLanguage.Str_Successful, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' The form is reset only after the service call returns; if it throws, the entered
                 ' deal stays on screen.
@@ -646,10 +652,10 @@ Public Class UcRPFXForward
     Private Sub CalcAmountFor_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcRetailAmt1.LostFocus, CalcRetailAmt2.LostFocus, CalcRetailRate.LostFocus
         Try
 
-            If sender.name = "CalcAmountFor" And CalcRetailAmt1.Value <> 0 Then
+            If sender.name = "CalcRetailAmt2" And CalcRetailAmt1.Value <> 0 Then
                 CalcRetailRate.EditValue = CalcRetailAmt2.EditValue / CalcRetailAmt1.EditValue
             End If
-            If sender.name = "CalcExRateFor" And CalcRetailAmt1.Value <> 0 Then
+            If sender.name = "CalcRetailRate" And CalcRetailAmt1.Value <> 0 Then
                 CalcRetailAmt2.EditValue = CalcRetailAmt1.EditValue * CalcRetailRate.EditValue
             End If
 
@@ -665,16 +671,16 @@ Public Class UcRPFXForward
 #Region "Whole Sale Price"
     Private Sub CalcWS_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcWSAmt1.LostFocus, CalcWSAmt2.LostFocus, CalcWSRate.LostFocus
         Try
-            If sender.name = "CalcWS" Then
+            If sender.name = "CalcWSAmt1" Then
                 CalcWSAmt1.EditValue = sender.value
                 CalcRetailAmt1.EditValue = CalcWSAmt1.EditValue
             End If
 
-            If sender.name = "CalcWSSettleValue" And CalcWSAmt1.Value <> 0 Then
+            If sender.name = "CalcWSAmt2" And CalcWSAmt1.Value <> 0 Then
                 CalcWSRate.EditValue = CalcWSAmt2.EditValue / CalcWSAmt1.EditValue
             End If
 
-            If sender.name = "CalcWSExchgRate" And CalcWSAmt1.EditValue <> 0 Then
+            If sender.name = "CalcWSRate" And CalcWSAmt1.EditValue <> 0 Then
                 CalcWSAmt2.EditValue = CalcWSAmt1.EditValue * CalcWSRate.EditValue
             End If
 
