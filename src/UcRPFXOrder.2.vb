@@ -229,8 +229,9 @@ Partial Public Class UcRPFXOrder
                 ' the dialog closes; the next drop-down press picks up the new pair.
                 Select Case UCase(sender.Name)
                     Case "CMBCURRPAIR"
-                        Dim oForm As New FormCurrencyPairSdf
-                        oForm.ShowDialog()
+                        Using oForm As New FormCurrencyPairSdf
+                            oForm.ShowDialog()
+                        End Using
                 End Select
 
             End If
