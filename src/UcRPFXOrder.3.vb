@@ -78,6 +78,7 @@ Partial Public Class UcRPFXOrder
                 Me.pcExRate.Visible = True
 
                 GridView1.Columns("WSProfit").Visible = True
+                GridView1.Columns("OrderExchgRateRetail").Visible = True
 
                 GridView1.Columns("qRepresentativeID").Visible = True
                 GridView1.Columns("qInstructionID").Visible = True
