@@ -18,12 +18,12 @@ Partial Public Class UcRPFXOrder
             Dim FocusRowDetailView As DataRow = occ_Sender.GetFocusedDataRow()
             Dim myCurr As String
             ' CellValueChanged fires after the edit is committed, so these locals already hold the
-            ' new value of the edited column. A blank cell in any of these four columns makes the
-            ' conversion throw, which ends in the Catch below.
-            Dim SellAmt As Double = CDbl(FocusRowDetailView.Item("SellAmt"))
-            Dim BuyAmt As Double = CDbl(FocusRowDetailView.Item("BuyAmt"))
-            Dim ExchgRate As Decimal = CDec(FocusRowDetailView.Item("OrderExchgRateRetail"))
-            Dim WSProfit As Double = CDbl(FocusRowDetailView.Item("WSProfit"))
+            ' new value of the edited column. A blank cell in any of these four columns is read as
+            ' zero.
+            Dim SellAmt As Double = If(IsDBNull(FocusRowDetailView.Item("SellAmt")), 0, CDbl(FocusRowDetailView.Item("SellAmt")))
+            Dim BuyAmt As Double = If(IsDBNull(FocusRowDetailView.Item("BuyAmt")), 0, CDbl(FocusRowDetailView.Item("BuyAmt")))
+            Dim ExchgRate As Decimal = If(IsDBNull(FocusRowDetailView.Item("OrderExchgRateRetail")), 0D, CDec(FocusRowDetailView.Item("OrderExchgRateRetail")))
+            Dim WSProfit As Double = If(IsDBNull(FocusRowDetailView.Item("WSProfit")), 0, CDbl(FocusRowDetailView.Item("WSProfit")))
 
 
             If e.Column.FieldName = "qFundCode" Then
@@ -264,7 +264,7 @@ Partial Public Class UcRPFXOrder
             End If
 
             ' CheckTotalAmt is called on every paint of a non-zero buy cell.
-            If e.Column.FieldName = "BuyAmt" And GridView1.GetRowCellValue(e.RowHandle, "BuyAmt") <> 0 Then
+            If e.Column.FieldName = "BuyAmt" AndAlso Not IsDBNull(GridView1.GetRowCellValue(e.RowHandle, "BuyAmt")) AndAlso GridView1.GetRowCellValue(e.RowHandle, "BuyAmt") <> 0 Then
                 If CheckTotalAmt() = False Then
                     e.Appearance.BackColor = Color.LightSalmon
                 End If
