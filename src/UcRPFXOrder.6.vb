@@ -317,7 +317,7 @@ Partial Public Class UcRPFXOrder
                 If bPass = True Then
                     For iCount As Integer = 0 To DtOrder.Rows.Count - 1
 
-                        If DtOrder(0).Status <> "PENDING" Then
+                        If DtOrder.Select("Status <> 'PENDING'").Length > 0 Then
                             MessageBox.Show("Status must be PENDING", MYLanguage.Hdr_Validation, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         Else
@@ -342,26 +342,26 @@ Partial Public Class UcRPFXOrder
                             ' check above ensures all rows share the pair and currencies.
                             dtpTradeDate.EditValue = DtOrder(0).TradeDate
 
-                            dtpSpotDate.EditValue = DtOrder(0).SettleDate
-
                             ' A change of value here runs cmbSettleTypeNDate_EditValueChanged,
-                            ' which can replace the spot date just set from the instruction with
-                            ' one worked out from the trade date.
+                            ' which works out a spot date from the trade date, so the stored
+                            ' settle date is set after it.
                             cmbSettleType.EditValue = SettleType
+
+                            dtpSpotDate.EditValue = DtOrder(0).SettleDate
 
                             cmbCurrPair.Text = DtOrder(0).FX_CurrencyPair
                             cmbSettCurr.Text = DtOrder(0).FX_SettCurrency
 
-                            ' Unlike LoadOrder, the transaction type here depends only on whether
-                            ' the settlement currency is the buy currency, not on bWSFlag.
+                            ' As in LoadOrder, the transaction type depends on whether the
+                            ' settlement currency is the buy currency and on bWSFlag.
                             If DtOrder(0).FX_SettCurrency = DtOrder(0).FX_BuyCur Then
-                                cmbTranType1.Text = StrCmdTranTypeBuy
+                                cmbTranType1.Text = If(bWSFlag, StrCmdTranTypeBuy, StrCmdTranTypeSell)
                                 cmbCurr1.EditValue = DtOrder(0).FX_SellCur
                                 cmbCurr2.EditValue = DtOrder(0).FX_BuyCur
                                 dtRowOrder("BuyAmt") = DtOrder(iCount).FX_SellRetailAmt
                                 dtRowOrder("SellAmt") = DtOrder(iCount).FX_BuyRetailAmt
                             Else
-                                cmbTranType1.EditValue = StrCmdTranTypeSell
+                                cmbTranType1.EditValue = If(bWSFlag, StrCmdTranTypeSell, StrCmdTranTypeBuy)
                                 cmbCurr1.EditValue = DtOrder(0).FX_BuyCur
                                 cmbCurr2.EditValue = DtOrder(0).FX_SellCur
                                 dtRowOrder("BuyAmt") = DtOrder(iCount).FX_BuyRetailAmt
@@ -398,6 +398,7 @@ Partial Public Class UcRPFXOrder
             Init()
             LoadInstructionOrder(frm.GetMultipleResult)
         End If
+        frm.Dispose()
     End Sub
 
 End Class
