@@ -291,6 +291,7 @@ Partial Public Class UcRPFXSwap
 
 			'do veto checking before next proceed
 			RefreshVetoCheck()
+			DTFXS.DefaultView.RowFilter = ""
 			' bVeto is set by RefreshVetoCheck, which scans every grid row; rows without a fund
 			' code pass, so only allocated funds can block the save.
 			If Not bVeto Then
