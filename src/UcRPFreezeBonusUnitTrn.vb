@@ -131,7 +131,7 @@ Public Class UcRPFreezeBonusUnitTrn
             Dim ldFreezeDT As Date
             Dim lbIsFreeze As Boolean
 
-            Dim lObjfrmFreezeUV As New FormFreezeUnit
+            Using lObjfrmFreezeUV As New FormFreezeUnit
 
             iRow = GridViewUnit.FocusedRowHandle
 
@@ -178,6 +178,7 @@ Public Class UcRPFreezeBonusUnitTrn
             ' The list reloads after the dialog closes, whatever its result, so it shows the
             ' stored state.
             LoadMstData()
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
