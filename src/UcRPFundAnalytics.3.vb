@@ -95,9 +95,9 @@ Partial Public Class UcRPFundAnalytics
 
     Private Sub gvFundSim_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvFundSim.CellValueChanged
         Try
-            ' This is a data source index, not a view row handle, so it still addresses the right
-            ' DTFA row when the grid is sorted or filtered.
-            Dim i As Integer = gvFundSim.GetFocusedDataSourceRowIndex
+            ' This is the focused row's position in DTFA, not a view row handle, so it still
+            ' addresses the right DTFA row when the grid is sorted or filtered.
+            Dim i As Integer = DTFA.Rows.IndexOf(gvFundSim.GetFocusedDataRow())
 
             ' Percentage and unit value change are kept paired. Editing T1 or T2 recomputes its
             ' unit change, and editing T1UFVChg or T2UFVChg recomputes the percentage.
@@ -116,7 +116,7 @@ Partial Public Class UcRPFundAnalytics
                 Dim sStockCode As String = gvFundSim.GetFocusedRowCellValue(gccStockCode)
                 ' Single quotes are doubled so a code containing an apostrophe cannot break the
                 ' DataTable filter expression.
-                If DTFA.Select("qStockCode = '" & Replace(sStockCode, "'", "''") & "'").Length > 0 Then
+                If DTFA.Select("qStockCode = '" & Replace(sStockCode, "'", "''") & "'").Length > 1 Then
                     sStockCode = ""
                     ' A rejected duplicate row is deleted outright. The exception below then skips
                     ' the risk refresh at the end and reaches the policy handler, which shows the
