@@ -441,7 +441,7 @@ Partial Public Class UcRPFundAnalytics
 
                     gvFundSim.FocusedRowHandle = iFocusedRow
                     gvFundSim.SetRowCellValue(iFocusedRow, gccStockCode, sStockCode)
-                    gvFundSim.SetRowCellValue(iFocusedRow, gccT1Perc, calcTargetPerc.EditValue)
+                    gvFundSim.SetRowCellValue(iFocusedRow, gccT2Perc, calcTargetPerc.EditValue)
             End Select
 
         Catch ex As Exception
