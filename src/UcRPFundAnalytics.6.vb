@@ -110,6 +110,8 @@ Partial Public Class UcRPFundAnalytics
                 Dim VDR As Integer = CInt(System.Math.Floor(VLevel))
                 If VUR > v_DT.Rows.Count Then VUR = v_DT.Rows.Count - 1
                 If VDR > v_DT.Rows.Count Then VDR = v_DT.Rows.Count - 1
+                If VUR < 1 Then VUR = 1
+                If VDR < 1 Then VDR = 1
                 v_DT.DefaultView.Sort = v_sT
                 Dim VLRtn As Double = v_DT.DefaultView.ToTable.Rows(VDR - 1)(v_sT)
                 Dim VURtn As Double = v_DT.DefaultView.ToTable.Rows(VUR - 1)(v_sT)
@@ -120,7 +122,9 @@ Partial Public Class UcRPFundAnalytics
                 Dim DTSort As New DataTable
 
                 DTSort = v_DT.DefaultView.ToTable
-                DTSort.Rows.RemoveAt(VR)
+                Do While DTSort.Rows.Count > VR
+                    DTSort.Rows.RemoveAt(VR)
+                Loop
 
                 CalcRiskMeasure = DTSort.Compute("Avg(" & v_sT & ")", "")
         End Select
