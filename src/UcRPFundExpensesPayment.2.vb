@@ -281,13 +281,15 @@ Partial Public Class UcRPFundExpensesPayment
                 Dim ldGST As Double = 0
                 Dim I As Integer
                 DTMain.Rows.Clear()
-                DTMain.Columns.Add(New DataColumn("Remark", GetType(String)))
-                DTMain.Columns.Add(New DataColumn("UploadStatus", GetType(String)))
-                DTMain.Columns.Add(New DataColumn("ID", GetType(String)))
-                DTMain.Columns.Add(New DataColumn("ActualGST", GetType(Double)))
-                DTMain.Columns.Add(New DataColumn("ActualServ", GetType(Double)))
-                DTMain.Columns.Add(New DataColumn("GST", GetType(Double)))
-                DTMain.Columns.Add(New DataColumn("Serv", GetType(Double)))
+                If Not DTMain.Columns.Contains("Remark") Then
+                    DTMain.Columns.Add(New DataColumn("Remark", GetType(String)))
+                    DTMain.Columns.Add(New DataColumn("UploadStatus", GetType(String)))
+                    DTMain.Columns.Add(New DataColumn("ID", GetType(String)))
+                    DTMain.Columns.Add(New DataColumn("ActualGST", GetType(Double)))
+                    DTMain.Columns.Add(New DataColumn("ActualServ", GetType(Double)))
+                    DTMain.Columns.Add(New DataColumn("GST", GetType(Double)))
+                    DTMain.Columns.Add(New DataColumn("Serv", GetType(Double)))
+                End If
                 For I = 0 To DTMain.Rows.Count - 1
                     DTMain(I)("ActualGST") = 0
                     DTMain(I)("ActualServ") = 0
@@ -373,6 +375,7 @@ Partial Public Class UcRPFundExpensesPayment
             ' ShowDialog blocks until the entry form closes. The list is then reloaded whether or
             ' not anything was saved.
             FundExpPayment.ShowDialog()
+            FundExpPayment.Dispose()
 
             ListPaymentTrn()
         Catch ex As Exception

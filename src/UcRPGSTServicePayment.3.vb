@@ -408,6 +408,7 @@ Partial Public Class UcRPGSTServicePayment
         Try
             Dim myGSTCrDrform As New FormGSTNewEntryCrDr
             myGSTCrDrform.ShowDialog()
+            myGSTCrDrform.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
