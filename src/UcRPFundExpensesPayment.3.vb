@@ -400,7 +400,7 @@ Partial Public Class UcRPFundExpensesPayment
             ' the uploaded ones.
             If chkAllSelect.Checked = True Then
 
-                For iCount As Integer = 0 To DtTemp.Rows.Count - 1 Step 1
+                For iCount As Integer = 0 To GvEXPPmtTrn.DataRowCount - 1 Step 1
                     ' Goes through the rows in grid order and maps each handle back to its table
                     ' row, so sorting or grouping in the grid does not mix up which rows get
                     ' ticked.
@@ -409,8 +409,7 @@ Partial Public Class UcRPFundExpensesPayment
                 Next
             Else
                 For iCount As Integer = 0 To DtTemp.Rows.Count - 1 Step 1
-                    iRow = GvEXPPmtTrn.ViewRowHandleToDataSourceIndex(iCount)
-                    DtTemp(iRow).Item("Selection") = False
+                    DtTemp(iCount).Item("Selection") = False
                 Next
             End If
         Catch ex As Exception
