@@ -321,7 +321,9 @@ Partial Public Class UcRPFundExpensesPayment
                     ' inside quoted literals in the function call text.
                     dtPayeeBank = FendarenServices.UtilityService.GetLookUpData("qPayeeCode|PayeeName|PayeeBankAccNo|PayeeBankAccName|PayeeBankCPCode|Email", "dbo.fn_SelectPayeeCode('" & newTable(itr).Item("qFundCode").ToString().Replace("'", "''") & "','" & newTable(itr).Item("qExpType").ToString().Replace("'", "''") & "')", "", "", Nothing, Nothing)
 
-                    If dtPayeeBank.Rows.Count = 0 Then
+                    Dim drPayee As DataRow = dtPayeeBank.AsEnumerable().FirstOrDefault(Function(p) p.Item("qPayeeCode").ToString() = newTable(itr).Item("qPayeeCode").ToString())
+
+                    If drPayee Is Nothing Then
                         XtraMessageBox.Show("Fund Payee Tagging not found. Fund Code: " & newTable(itr).Item("qFundCode") & ". Expenses Type: " & newTable(itr).Item("qExpType") & ". Payee Code: " & newTable(itr).Item("qPayeeCode"))
                         Exit Sub
                     Else
@@ -338,12 +340,12 @@ Partial Public Class UcRPFundExpensesPayment
                         tmpDr.Item("InvoiceNo") = newTable(itr).Item("InvoiceNo")
                         tmpDr.Item("PVExpTypeDesc") = newTable(itr).Item("PVExpTypeDesc")
                         tmpDr.Item("ExtraDesc") = newTable(itr).Item("ExtraDesc")
-                        ' Bank details come from the first row returned for this fund and expense
-                        ' type.
-                        tmpDr.Item("PayeeBankAccNo") = dtPayeeBank(0).Item("PayeeBankAccNo")
-                        tmpDr.Item("PayeeBankAccName") = dtPayeeBank(0).Item("PayeeBankAccName")
-                        tmpDr.Item("PayeeBankCPCode") = dtPayeeBank(0).Item("PayeeBankCPCode")
-                        tmpDr.Item("PayeeEmail") = dtPayeeBank(0).Item("Email")
+                        ' Bank details come from the row returned for this fund and expense type
+                        ' whose payee code matches the row's payee code.
+                        tmpDr.Item("PayeeBankAccNo") = drPayee.Item("PayeeBankAccNo")
+                        tmpDr.Item("PayeeBankAccName") = drPayee.Item("PayeeBankAccName")
+                        tmpDr.Item("PayeeBankCPCode") = drPayee.Item("PayeeBankCPCode")
+                        tmpDr.Item("PayeeEmail") = drPayee.Item("Email")
                         tmpDr.Item("AccrualCurrency") = newTable(itr).Item("AccrualCurrency")
                         tmpDr.Item("PayCurrency") = newTable(itr).Item("PayCurrency")
                         tmpDr.Item("PaymentMode") = newTable(itr).Item("PaymentMode")
