@@ -225,7 +225,7 @@ Partial Public Class UcRPFundView
             Dim cellvalue As String = dataRowCurrentSelect(0).ToString
             ' Like the asset class click, this replaces whatever filter was active, so the asset
             ' class selection is dropped.
-            GridViewStock.ActiveFilterString = "[qKLSESector] = " & cellvalue
+            GridViewStock.ActiveFilterString = "[qKLSESector] = '" & Replace(cellvalue, "'", "''") & "'"
             GridViewStock.RefreshData()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -239,7 +239,7 @@ Partial Public Class UcRPFundView
             If DTMstFundView.Rows.Count = 0 And DTBndMstFundView.Rows.Count = 0 Then Exit Sub
             Dim cellvalue As String = dataRowCurrentSelect(0).ToString
             ' This replaces the active filter in the same way as the local sector click.
-            GridViewStock.ActiveFilterString = "[qIntSector] = " & cellvalue
+            GridViewStock.ActiveFilterString = "[qIntSector] = '" & Replace(cellvalue, "'", "''") & "'"
             GridViewStock.RefreshData()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
