@@ -671,8 +671,8 @@ Partial Public Class UcRPFundView
                 ' These totals decide whether the weight and freeze columns are shown. An empty
                 ' table gives DBNull and so 0. Pending equity rows have FreezeUnit 0, so they
                 ' never make the freeze column appear on their own.
-                Dim TotalWeight As Double = IIf(IsDBNull(DTMstFundView.Compute("SUM(Weight)", "")), 0, DTMstFundView.Compute("SUM(Weight)", ""))
-                Dim FreezeUnits As Double = IIf(IsDBNull(DTMstFundView.Compute("SUM(FreezeUnit)", "")), 0, DTMstFundView.Compute("SUM(FreezeUnit)", ""))
+                Dim TotalWeight As Double = If(m_ProductType = "EQT", CDbl(IIf(IsDBNull(DTMstFundView.Compute("SUM(Weight)", "")), 0, DTMstFundView.Compute("SUM(Weight)", ""))), 0)
+                Dim FreezeUnits As Double = If(m_ProductType = "EQT", CDbl(IIf(IsDBNull(DTMstFundView.Compute("SUM(FreezeUnit)", "")), 0, DTMstFundView.Compute("SUM(FreezeUnit)", ""))), 0)
 
                 If TotalWeight = 0 Then
                     Me.GvColWeight.Visible = False
