@@ -23,7 +23,7 @@ Partial Public Class UcRPFundView
     ''' owns the workbook from there on.
     ''' </summary>
     Private Sub BtnExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExcel.Click
-        Dim xlApp As Microsoft.Office.Interop.Excel.Application
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             ' Export goes ahead if any one holdings table has rows. The asset class and sector
             ' grids are read below whether or not they hold anything.
@@ -374,6 +374,16 @@ Partial Public Class UcRPFundView
             End If
 
         Catch ex As Exception
+            If xlApp IsNot Nothing Then
+                Try
+                    xlApp.DisplayAlerts = False
+                    xlApp.Workbooks.Close()
+                    xlApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                Catch
+                End Try
+                xlApp = Nothing
+            End If
             ' The policy decides whether the error is shown or passed on. Rethrowing happens only
             ' when HandleException returns True.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
