@@ -496,7 +496,7 @@ Public Class UcRPGLChartSdf
     ''' </summary>
     Private Sub ValidateGL(v_GLCode As String)
         Dim dt As RS_SDFAccounting.dsSDFAccounting.BoAAAGLChartSdfDataTable = FendarenServices.SDFAccoutingService.GetGLChart()
-        Dim dtGLCode As RS_SDFAccounting.dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable = FendarenServices.SDFAccoutingService.GetGLMapLibCode(v_GLCode.Substring(0, 3))
+        Dim dtGLCode As RS_SDFAccounting.dsSDFAccounting.BoAAAGLMapLibrarySdfDataTable = FendarenServices.SDFAccoutingService.GetGLMapLibCode(Strings.Left(v_GLCode, 3))
         ' This holds the category key from the first column of the CMBGLCat lookup.
         Dim GLCatCase As String = CMBGLCat.EditValue
         Dim intValue As Integer
@@ -511,7 +511,7 @@ Public Class UcRPGLChartSdf
                     txtGLCode.Focus()
                     Exit Sub
 
-                ElseIf IsNumeric((txtGLCode.EditValue).ToString().Substring(0, 5)) > 0 Then
+                ElseIf IsNumeric(Strings.Left((txtGLCode.EditValue).ToString(), 5)) > 0 Then
                     MessageBox.Show(MYLanguage.Str_InvalidGLCodeEntered, MYLanguage.Str_InputError, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     txtGLCode.EditValue = Nothing
                     txtGLCode.Focus()
