@@ -188,9 +188,9 @@ Partial Public Class UCRPIRSDealEntry
                     End If
 
 
-                    ' The benchmark date is joined into the filter as text using the control
-                    ' value's default string form.
-                    calcFloatRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("FloatIndex"), " And qDate = '" & dtpNCD.EditValue & "'"))
+                    ' The benchmark date is joined into the filter as text in the culture-neutral
+                    ' yyyyMMdd form.
+                    calcFloatRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("FloatIndex"), " And qDate = '" & CDate(dtpNCD.EditValue).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"))
 
                     Dim dblCumPV As Double = 0
                     Dim dblPV As Double = 0
@@ -353,7 +353,7 @@ Partial Public Class UCRPIRSDealEntry
                             cmbCSwapFloatIndex.SetMyValue(dtHolding(0).Item("SecFloatIndex"))
                             If sCTrnMode <> "S" Then
                                 calcCRate.Value = dtHolding(0).Item("fRefPrice")
-                                calcCSwapRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("SecFloatIndex"), " And qDate = '" & dtHolding(0).Item("NCD") & "'"))
+                                calcCSwapRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("SecFloatIndex"), " And qDate = '" & CDate(dtHolding(0).Item("NCD")).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"))
 
                             End If
                         Case "5"
@@ -362,7 +362,7 @@ Partial Public Class UCRPIRSDealEntry
                             cmbCFloatIndex.SetMyValue(dtHolding(0).Item("FloatIndex"))
                             If sCTrnMode <> "S" Then
                                 calcCSwapRate.Value = dtHolding(0).Item("PurchaseYTM")
-                                calcCRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("FloatIndex"), " And qDate = '" & dtHolding(0).Item("NCD") & "'"))
+                                calcCRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("FloatIndex"), " And qDate = '" & CDate(dtHolding(0).Item("NCD")).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"))
 
                             End If
                         Case "6"
@@ -372,8 +372,8 @@ Partial Public Class UCRPIRSDealEntry
                             cmbCSwapFloatIndex.SetMyValue(dtHolding(0).Item("SecFloatIndex"))
 
                             If sCTrnMode <> "S" Then
-                                calcCRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("FloatIndex"), " And qDate = '" & dtHolding(0).Item("NCD") & "'"))
-                                calcCSwapRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("SecFloatIndex"), " And qDate = '" & dtHolding(0).Item("NCD") & "'"))
+                                calcCRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("FloatIndex"), " And qDate = '" & CDate(dtHolding(0).Item("NCD")).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"))
+                                calcCSwapRate.Value = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", dtHolding(0).Item("SecFloatIndex"), " And qDate = '" & CDate(dtHolding(0).Item("NCD")).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"))
                             End If
                     End Select
                     ' The LCD rates always come from row 0, whatever the DerType or mode, and the

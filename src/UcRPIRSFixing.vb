@@ -253,9 +253,10 @@ Public Class UcRPIRSFixing
                 ' for the security's country. For example, Frequency 4 and NCD 15 Jan give about
                 ' 15 Apr, shifted if that is not a working day.
                 DTIRS(i).Item("NNCD") = FendarenServices.UtilityService.GetWorkDay(DateAdd(DateInterval.Month, 12 / CInt(DTIRS(i).Item("Frequency")), DTIRS(i).Item("NCD")), 0, sCountrycode)
-                ' The float rate is the benchmark rate for FloatIndex on the NCD date. It
-                ' overwrites whatever rate the service returned.
-                DTIRS(i).Item("ValueYTM") = CDbl(FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", DTIRS(i).Item("FloatIndex"), " And qDate = '" & DTIRS(i).Item("NCD") & "'"))
+                ' The float rate is the benchmark rate for FloatIndex on the NCD date. When a
+                ' benchmark rate exists, it overwrites the rate the service returned.
+                Dim sRate As String = FendarenServices.UtilityService.GetDesc("Rate", "aaAAARateBenchmarkSdf", "qBenchmarkCode", DTIRS(i).Item("FloatIndex"), " And qDate = '" & CDate(DTIRS(i).Item("NCD")).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'")
+                If Not String.IsNullOrEmpty(sRate) Then DTIRS(i).Item("ValueYTM") = CDbl(sRate)
                 ' The settlement amount uses the float rate set on the line above, so these two
                 ' lines must stay in this order.
                 DTIRS(i).Item("SCNetProceed") = IRSInterest(DTIRS(i).Item("qMasterID"), DTIRS(i).Item("UnitFaceValue"), DTIRS(i).Item("ValueYTM"), DTIRS(i).Item("FixedRate"), DTIRS(i).Item("LCD"), DTIRS(i).Item("NCD"), DTIRS(i).Item("PurchaseDate"), DTIRS(i).Item("MaturityDate"), DTIRS(i).Item("DayCountBasis"), DTIRS(i).Item("Frequency"), DTIRS(i).Item("StockCurrency"))
