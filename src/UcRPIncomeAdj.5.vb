@@ -52,19 +52,18 @@ Partial Public Class UcRPIncomeAdj
 
     Private Sub CheckValue()
         If txtGrossDividend.BackColor = Color.LightBlue _
-        And CDbl(txtGrossDividend.Text) = 0 _
-        And txtGrossDividend.BackColor = Color.LightYellow Then
+        And CDbl(txtGrossDividend.Text) = 0 Then
             txtGrossDividend.BackColor = Color.LightYellow
             txtGrossDividend.Enabled = False
         End If
         If txtTaxExemp.BackColor = Color.LightBlue _
-        And CDbl(txtTaxExemp.Text) = 0 And txtTaxExemp.BackColor = Color.LightYellow Then
+        And CDbl(txtTaxExemp.Text) = 0 Then
             txtTaxExemp.BackColor = Color.LightYellow
             txtTaxExemp.Enabled = False
         End If
 
         If txtDividendTax.BackColor = Color.LightBlue _
-        And CDbl(txtDividendTax.Text) = 0 And txtDividendTax.BackColor = Color.LightYellow Then
+        And CDbl(txtDividendTax.Text) = 0 Then
             txtDividendTax.BackColor = Color.LightYellow
             txtDividendTax.Enabled = False
         End If
