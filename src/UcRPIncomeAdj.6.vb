@@ -342,6 +342,9 @@ Partial Public Class UcRPIncomeAdj
                         txtSCIncPur.Text = 0
                     End If
 
+                    ' Codes without a rule of their own below show the stored local tax gross.
+                    txtSCTaxGrossProceed.Text = Math.Round(Math.Abs(.BrokerageFee), 2)
+
                     ' The transaction code overrides the local fields set above. BI zeroes every
                     ' local tax field, ZB overwrites three of them, SI and SZ recompute tax and
                     ' gross, and any other code keeps the fallback values.
