@@ -101,8 +101,8 @@ Partial Public Class UcRPIncomeAdj
                     ratio = Math.Abs(CDec(txtCummFV.Text)) / c_Holding
                 End If
         End Select
-        ' With auto-adjust every field is rescaled; otherwise only the difference is recomputed.
-        If chkAutoAdjust.Checked = True Then
+        ' With auto-adjust and a usable ratio every field is rescaled; otherwise only the difference is recomputed.
+        If chkAutoAdjust.Checked = True AndAlso Not (Double.IsNaN(ratio) OrElse Double.IsInfinity(ratio)) Then
             SplitValue(ratio)
         Else
             CountTheBalancing()
