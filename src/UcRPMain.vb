@@ -173,7 +173,7 @@ Public Class UcRPMain
     Private Sub BgWDashBoard_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BgWDashBoard.DoWork
         Try
             ' The loop ends only when iBgWLoop is 0, and only the catch in SetValue sets it. After
-            ' any refresh failure the periodic refresh stops for the life of this control.
+            ' the control is disposed the periodic refresh stops.
             Do Until iBgWLoop = 0
                 SetValue()
                 ' 300000 ms is 5 minutes between refreshes. The worker thread sleeps, not the UI
@@ -213,8 +213,7 @@ Public Class UcRPMain
             Dim C1Count As Integer
             Dim C2Count As Integer
             FendarenServices.SDFSODEODService.GetMaxCycleSeq(C1Count, C2Count)
-            ' MaxValue is set before Value. Value later equals the same count, so the arc is
-            ' always drawn full.
+            ' MaxValue is set before Value. Value later takes the current cycle sequence.
             GaugeCycle1_ArcScale2.MaxValue = C1Count
             GaugeCycle2_ArcScale2.MaxValue = C2Count
 
@@ -251,17 +250,16 @@ Public Class UcRPMain
 
             End If
 
-            GaugeCycle1_ArcScale2.Value = C1Count
-            GaugeCycle2_ArcScale2.Value = C2Count
+            GaugeCycle1_ArcScale2.Value = Seq1
+            GaugeCycle2_ArcScale2.Value = Seq2
 
             LblCycle1Date.Text = Dtime
             LblCycle1EOD.Text = C1Flag.ToString
             LblCycle1Seq.Text = Seq1.ToString
             LblCycle1Detail.Text = Details
 
-            ' "-" is shown only when the current culture's short date pattern renders the unset
-            ' date as exactly this text.
-            If Dtime2.ToShortDateString = "01-Jan-0001" Then LblCycle2Date.Text = "-" Else LblCycle2Date.Text = Dtime2
+            ' "-" is shown when the cycle 2 date is unset.
+            If Dtime2 = Date.MinValue Then LblCycle2Date.Text = "-" Else LblCycle2Date.Text = Dtime2
             LblCycle2EOD.Text = C2Flag.ToString
             LblCycle2Seq.Text = Seq2.ToString
             LblCycle2Detail.Text = Details2
@@ -271,9 +269,13 @@ Public Class UcRPMain
             lbLastUpdated.Text = DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss tt")
             Application.DoEvents()
         Catch ex As Exception
-            ' Errors here are not passed to the exception policy. This flag stops the worker loop
-            ' after its current sleep.
-            iBgWLoop = 0
+            ' Errors here are passed to the exception policy and the next refresh tries again.
+            ' Once the control is disposed this flag stops the worker loop after its current sleep.
+            If Me.IsDisposed Then
+                iBgWLoop = 0
+            Else
+                ExceptionPolicy.HandleException(ex, "PresentationPolicy")
+            End If
         End Try
 
     End Sub
