@@ -261,7 +261,7 @@ Partial Public Class UcRPManualJournalEntryScr
         Try
             ' This runs on both EditValueChanged and TextChanged. Clearing the account code leaves
             ' the asset account type in its last state.
-            If CmbAccountCode.Text <> "" Then
+            If CmbAccountCode.Text <> "" AndAlso Convert.ToString(CmbAccountCode.EditValue) <> "" Then
                 ' Account codes starting with "5", and the code "999999", get the asset account
                 ' type forced to "000". The editor is enabled only long enough to set the value,
                 ' then locked so the user cannot change it.
