@@ -58,15 +58,15 @@ Partial Public Class UcRPManualJournalEntryScr : Inherits DevExpress.XtraEditors
                             Dim dblCurDate As Double
                             Dim diffEntry As Double = 0
 
-                            ' Debits and credits already in the grid for this account and currency
-                            ' are both added to the new amount. For example, with a balance of
+                            ' Credits already in the grid for this account and currency are added
+                            ' to the new amount and debits are subtracted. For example, with a balance of
                             ' 1,000.00, a listed credit of 300.00 and a new credit of 800.00, the
                             ' total is 1,100.00 and the line is refused.
                             If dtMJTrn.Rows.Count > 0 Then
                                 Dim obDebit As Object = dtMJTrn.Compute("Sum(Debit)", "Account = '" & CmbAccountCode.EditValue & "' And Currency = '" & CmbCurrency.EditValue & "'")
                                 Dim obCredit As Object = dtMJTrn.Compute("Sum(Credit)", "Account = '" & CmbAccountCode.EditValue & "' And Currency = '" & CmbCurrency.EditValue & "'")
 
-                                If obDebit IsNot DBNull.Value Then diffEntry += Convert.ToDouble(obDebit)
+                                If obDebit IsNot DBNull.Value Then diffEntry -= Convert.ToDouble(obDebit)
                                 If obCredit IsNot DBNull.Value Then diffEntry += Convert.ToDouble(obCredit)
                             End If
 
@@ -244,9 +244,8 @@ Partial Public Class UcRPManualJournalEntryScr : Inherits DevExpress.XtraEditors
         Try
             If e.Button.Index = 0 Then
                 If (XtraMessageBox.Show(MYLanguage.Str_DeleteLedgerEntry, MYLanguage.Stt_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes) Then
-                    ' The DataTable is indexed by the grid's focused row handle, so this relies on
-                    ' the grid rows lining up with the table rows.
-                    dtMJTrn(GridView.FocusedRowHandle).Delete()
+                    ' The data row behind the grid's focused row handle is deleted.
+                    GridView.GetDataRow(GridView.FocusedRowHandle).Delete()
                     CalculateChecking()
                 End If
             ElseIf e.Button.Index = 1 Then
@@ -256,31 +255,31 @@ Partial Public Class UcRPManualJournalEntryScr : Inherits DevExpress.XtraEditors
                 ' When the focused row has no fund code, there is nothing to load.
                 If sFundCode = String.Empty Then
                     Return
-                ElseIf dtMJTrn(GridView.FocusedRowHandle).Item("Currency") = CmbCurrency.EditValue Then
-                    CmbAccountCode.SetMyValue(dtMJTrn(GridView.FocusedRowHandle).Item("GL"))
-                    cmbAssetAccCode.SetMyValue(dtMJTrn(GridView.FocusedRowHandle).Item("AssetAccCode"))
-                    mmDescription.Text = dtMJTrn(GridView.FocusedRowHandle).Item("Description")
+                ElseIf GridView.GetDataRow(GridView.FocusedRowHandle).Item("Currency") = CmbCurrency.EditValue Then
+                    CmbAccountCode.SetMyValue(GridView.GetDataRow(GridView.FocusedRowHandle).Item("GL"))
+                    cmbAssetAccCode.SetMyValue(GridView.GetDataRow(GridView.FocusedRowHandle).Item("AssetAccCode"))
+                    mmDescription.Text = GridView.GetDataRow(GridView.FocusedRowHandle).Item("Description")
 
                     ' A debit of zero is treated as a credit line.
-                    If dtMJTrn(GridView.FocusedRowHandle).Item("Debit") > 0 Then
+                    If GridView.GetDataRow(GridView.FocusedRowHandle).Item("Debit") > 0 Then
                         CmbLedgerType.SelectedIndex = 0
-                        calAmount.Value = dtMJTrn(GridView.FocusedRowHandle).Item("Debit")
+                        calAmount.Value = GridView.GetDataRow(GridView.FocusedRowHandle).Item("Debit")
                     Else
                         CmbLedgerType.SelectedIndex = 1
-                        calAmount.Value = dtMJTrn(GridView.FocusedRowHandle).Item("Credit")
+                        calAmount.Value = GridView.GetDataRow(GridView.FocusedRowHandle).Item("Credit")
                     End If
 
                     ' A suspense line keeps its full GLCode so that re-adding it takes the sGLCode
                     ' branch. Any other line clears sGLCode so the GLCode is rebuilt from the
                     ' editors.
-                    If dtMJTrn(GridView.FocusedRowHandle).Item("GL") = "999999" Then
-                        sGLCode = dtMJTrn(GridView.FocusedRowHandle).Item("GLCode")
+                    If GridView.GetDataRow(GridView.FocusedRowHandle).Item("GL") = "999999" Then
+                        sGLCode = GridView.GetDataRow(GridView.FocusedRowHandle).Item("GLCode")
                     Else
                         sGLCode = ""
                     End If
 
                     ' The row is removed only after its values are copied into the editors.
-                    dtMJTrn(GridView.FocusedRowHandle).Delete()
+                    GridView.GetDataRow(GridView.FocusedRowHandle).Delete()
                     CalculateChecking()
                     CmbAccountCode.Focus()
                 Else
