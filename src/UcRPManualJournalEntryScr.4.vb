@@ -6,10 +6,10 @@ Partial Public Class UcRPManualJournalEntryScr
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub btnBatchUpload_Click(sender As Object, e As EventArgs) Handles btnBatchUpload.Click
+        Dim wb As Workbook = Nothing
+        Dim oFD As OpenFileDialog = Nothing
         Try
             Dim sFile As String
-            Dim wb As Workbook
-            Dim oFD As OpenFileDialog
 
             wb = New Workbook
 
@@ -343,6 +343,9 @@ Partial Public Class UcRPManualJournalEntryScr
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
+        Finally
+            If oFD IsNot Nothing Then oFD.Dispose()
+            If wb IsNot Nothing Then wb.Dispose()
         End Try
 
     End Sub
