@@ -136,7 +136,7 @@ Partial Public Class UcRPMultipurposeTran
     ''' </summary>
     Private Sub txt_EditValueChanged(sender As Object, e As EventArgs) Handles txtCost.EditValueChanged, txtExpenses.EditValueChanged _
         , txtAmortAccre.EditValueChanged, txtIncome.EditValueChanged, txtGains.EditValueChanged, txtExchgRate.EditValueChanged _
-        , txtExFaceValue.EditValueChanged
+        , txtExFaceValue.EditValueChanged, txtPreAcq.EditValueChanged
         Try
             ' Nothing is recomputed while bCalc is False.
             If bCalc Then
