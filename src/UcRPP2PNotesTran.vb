@@ -181,7 +181,7 @@ Public Class UcRPP2PNotesTran
 
     Private Sub btnTransaction_Click(sender As Object, e As EventArgs) Handles btnTransaction.Click
         Try
-            Dim objdlg As New FormRPP2PNotesTran
+            Using objdlg As New FormRPP2PNotesTran
 
             objdlg.ShowDialog()
 
@@ -192,6 +192,7 @@ Public Class UcRPP2PNotesTran
                     btnSearch_Click(Nothing, Nothing)
                 End If
             End If
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -379,12 +380,12 @@ Public Class UcRPP2PNotesTran
             chkSelectAll.Checked = False
 
             Dim idx As Int32
-            For i As Int32 = 0 To GridViewTran.RowCount - 1
-                idx = Me.GridViewTran.ViewRowHandleToDataSourceIndex(i)
+            For i As Int32 = 0 To DTMst.Rows.Count - 1
+                idx = i
 
                 ' The edit columns start empty. Each row is seeded from the server's calculated
-                ' figures, so an untouched row posts the server values. Rows are reached through
-                ' view row handles, so only rows the view currently shows are seeded.
+                ' figures, so an untouched row posts the server values. Every row in the table
+                ' is seeded, whether or not the view currently shows it.
                 DTMst(idx)("GrossCalcProfitEdit") = DTMst(idx)("GrossCalcProfit")
                 DTMst(idx)("NetCalcProfitEdit") = DTMst(idx)("NetCalcProfit")
                 DTMst(idx)("CalcServiceFeeEdit") = DTMst(idx)("CalcServiceFee")
@@ -488,11 +489,12 @@ Public Class UcRPP2PNotesTran
                 GvColFundCode.Visible = True
                 GvColFundCode.VisibleIndex = 2
 
-                GridViewTran.ExportToXlsx(saveDlg.FileName)
-
-
-                GvColSelect.Visible = True
-                GvColFundCode.Visible = False
+                Try
+                    GridViewTran.ExportToXlsx(saveDlg.FileName)
+                Finally
+                    GvColSelect.Visible = True
+                    GvColFundCode.Visible = False
+                End Try
 
                 XtraMessageBox.Show("Export successful!", "Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
