@@ -308,12 +308,14 @@ Public Class UcRPPITranUpload
             m_dtSettleDatePI, m_sBuySell, m_dPoolPrice, m_dPoolUnit, m_dPoolNP, m_dPoolSD,
             m_dPoolCF, m_dPoolBF, m_dPoolST, m_dPoolGP, m_sFundCodePool, m_sBroker) Then
 
+                SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show("The transaction data has been successfully uploaded.",
                                     "Upload Successful", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' After success the state is cleared and dataTable is Nothing. Another click then
                 ' stops at the no-data check instead of uploading the same file twice.
                 Initial()
             Else
+                SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show(
                     "An error occurred while uploading the transaction data. Please try again or contact support if the issue persists.",
                     "Upload Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
