@@ -237,7 +237,7 @@ Partial Public Class UcRBBondTransaction
             End If
             ' Fees are subtracted from proceeds on a sell and added otherwise. Market value here
             ' is always the capital-value share, rounded later by DataRowCurrencyRounding.
-            If e.Column.FieldName = "Adjustment" Or e.Column.FieldName = "OtherFees" Then
+            If (e.Column.FieldName = "Adjustment" Or e.Column.FieldName = "OtherFees") And calcTtlFaceValue.Value > 0 Then
                 dUnit = v_GridView.GetFocusedRowCellValue("AllocateUnit")
 
                 dOtherFees = v_GridView.GetFocusedRowCellValue("OtherFees")
@@ -256,7 +256,7 @@ Partial Public Class UcRBBondTransaction
                 If dAccruedInt > 0 Then drNewRow.Item("AccruedInt") = Round(dAccruedInt + dAdjust, 2, MidpointRounding.AwayFromZero)
 
                 dWSSettledValue = ((dUnit * CalcPrice.Value) / 100) + dAccruedInt + dOtherFees
-                drNewRow.Item("WSSettledValue") = Round(dWSSettledValue + dAdjust, 2, MidpointRounding.AwayFromZero)
+                drNewRow.Item("WSSettledValue") = Round(dWSSettledValue, 2, MidpointRounding.AwayFromZero)
 
                 drNewRow.Item("Proceed") = Round(dProceed + dAdjust, 2, MidpointRounding.AwayFromZero)
                 drNewRow.Item("MarketValue") = dMthValue

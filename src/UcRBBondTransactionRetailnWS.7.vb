@@ -121,7 +121,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
 
             End If
 
-            If e.Column.FieldName = "Adjustment" Or e.Column.FieldName = "OtherFees" Then
+            If (e.Column.FieldName = "Adjustment" Or e.Column.FieldName = "OtherFees") And calcTtlFaceValue.Value > 0 Then
                 decAllocatevalue = CDec(v_GridView.GetFocusedRowCellValue("AllocateUnit"))
                 decOtherFee = CDec(v_GridView.GetFocusedRowCellValue("OtherFees"))
                 decAccInt = (decAllocatevalue * calcAccInt.Value / calcTtlFaceValue.Value)
@@ -139,7 +139,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                 End If
 
                 decWSSettledValue = (decAllocatevalue * CalcPrice.Value / 100 + decAccInt + decOtherFee)
-                dr("WSSettledValue") = Math.Round(decWSSettledValue + decAdj, 2, MidpointRounding.AwayFromZero)
+                dr("WSSettledValue") = Math.Round(decWSSettledValue, 2, MidpointRounding.AwayFromZero)
                 dr("Proceed") = Math.Round(decProceed + decAdj, 2, MidpointRounding.AwayFromZero)
 
                 ' Market value is stored unrounded here; DataRowCurrencyRounding rounds it at the
