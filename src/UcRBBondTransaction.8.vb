@@ -207,7 +207,11 @@ Partial Public Class UcRBBondTransaction
                 ' Settled value uses the dealer price, not the client price, and leaves out the
                 ' adjustment.
                 dWSSettledValue = ((dUnit * CalcPrice.Value) / 100) + dAccruedInt + dOtherFees
-                dProceed = dMthValue + dAccruedInt + dOtherFees
+                If (CmbBndTranMode.Text = "Sell") Then
+                    dProceed = dMthValue + dAccruedInt - dOtherFees
+                Else
+                    dProceed = dMthValue + dAccruedInt + dOtherFees
+                End If
 
                 ' The adjustment goes into accrued interest only when that is positive, but it
                 ' always goes into proceeds.

@@ -88,7 +88,11 @@ Partial Public Class UcRBBondTransactionRetailnWS
                     decProfit = ((decAllocatevalue * CalcPrice.Value / 100) - decBaseMarkUp)
                 End If
                 decWSSettledValue = (decAllocatevalue * CalcPrice.Value / 100 + decAccInt + decOtherFee)
-                decProceed = (decMarketvalue + decAccInt + decOtherFee)
+                If CmbBndTranMode.Text = "Sell" Then
+                    decProceed = (decMarketvalue + decAccInt - decOtherFee)
+                Else
+                    decProceed = (decMarketvalue + decAccInt + decOtherFee)
+                End If
                 ' The adjustment goes into accrued interest only when interest is positive, but
                 ' into proceeds always.
                 If decAccInt > 0 Then
