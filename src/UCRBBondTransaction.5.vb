@@ -22,6 +22,7 @@ Partial Public Class UcRBBondTransaction
             fm.ShowDialog()
             DTgrid = New DataTable
             DTgrid = fm.ReturnSelectedMethod(sParcelID, dtBuyDate, sQMasterID, iType)
+            fm.Dispose()
             Cursor = Cursors.Default
             For i = 0 To DTgrid.Rows.Count - 1
                 ' Holdings selected for a sale start with no market value, accrued interest or

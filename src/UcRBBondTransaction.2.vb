@@ -338,6 +338,7 @@ Partial Public Class UcRBBondTransaction
                 objfrm.Set_Parameters(sender.GetFocusedRowCellValue("qFundCode").ToString, CStr(Me.cmbBndStock.EditValue), sTrnMode, "A",
                                       0, 1, 0)
                 objfrm.ShowDialog()
+                objfrm.Dispose()
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then

@@ -15,6 +15,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
                 Dim frmLimitDetails As New FormLimitDetails
                 frmLimitDetails.Set_Parameters(sender.GetFocusedRowCellValue("qFundCode").ToString, cmbBndStock.EditValue, sTrnMode, "A", 0, 1, 0)
                 frmLimitDetails.ShowDialog()
+                frmLimitDetails.Dispose()
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then : Throw
@@ -340,6 +341,7 @@ Partial Public Class UcRBBondTransactionRetailnWS
             FrmRBBndHolding.ShowDialog()
             DTgrid = New DataTable
             DTgrid = FrmRBBndHolding.ReturnSelectedMethod(sParcel, napTradeDate, sRadarID, napThruReversal)
+            FrmRBBndHolding.Dispose()
 
             Cursor = Cursors.Default
             '+++ init bond purchas & sell
