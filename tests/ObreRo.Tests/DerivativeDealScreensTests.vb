@@ -100,6 +100,26 @@ Public Class DerivativeDealScreensTests
         Assert.Equal(111, fundCodeWidth)
     End Sub
 
+    ' PORTFOLIO > Derivative Event Management: a fractional price entered on a leg whose FX rate is 2
+    ' gives the residual cash in the stock currency, the fractional units times the price over the rate.
+    <Fact>
+    Public Sub DerivativeEventManagementResidualCashIsConvertedByTheRate()
+        SignIn()
+        AppServer.Store.Insert("spGenDerEvent", "qStockCode", "DDSKI01", "qFundCode", "FUND01", "qAgentCode", "AGTKI", "StockCurrency", "MYR", "qMasterID", "DDSKIM1",
+                               "ParcelID", "DDSKIP1", "PeriodNo", "1", "MasterRow", 1, "SelectRow", False, "KIFractionalUnit", 4D, "ExRateSCUC", "2")
+        Dim uc As New ObreRo.UcRPDEVEventMngt
+        Dim cash As Object = Nothing
+        OpenTab(uc, "DEV Event Management", Sub()
+                                                Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").EditValue = "DDSKI01"
+                                                Press(uc, "btnEnquiry")
+                                                Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDEVEvtMngt")
+                                                CType(grid.MainView, DevExpress.XtraGrid.Views.Base.ColumnView).SetRowCellValue(0, "KIFractionalPrice", 10D)
+                                                cash = CType(grid.DataSource, DataTable).Rows(0)("KIResidualCash")
+                                            End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(20D, CDec(cash))
+    End Sub
+
     ' PORTFOLIO > Shariah Reclassification Upload: Upload without the SC or Index picked is refused;
     ' with Index picked the upload runs and the screen is cleared for the next one.
     <Fact>

@@ -259,6 +259,26 @@ Public Class ExportAndUploadScreensTests
         Assert.Equal({"2026-09-10", "2027-08-10"}, {agedPayments.First(), agedPayments.Last()})
     End Sub
 
+    ' LOAN > Analysis > Projected Schedule: LOANAP98, not approved, has no schedule; projected after
+    ' LOANAP97 it leaves no bar, chart title or heading of LOANAP97.
+    <Fact>
+    Public Sub ProjectedScheduleOfAnAccountWithoutScheduleLeavesNothingOfThePreviousOne()
+        SignIn()
+        Dim uc As New UcRLProjectedSchedule
+        Dim shown As String() = Nothing
+        Tab(uc, "Projected Schedule",
+            Sub()
+                Dim account = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbLoanAccCode")
+                account.SetMyValue("LOANAP97")
+                Press(uc, "btnProject")
+                account.SetMyValue("LOANAP98")
+                Press(uc, "btnProject")
+                Dim chart = Find(Of DevExpress.XtraCharts.ChartControl)(uc, "chartProjSchedule")
+                shown = {CStr(Enumerable.Range(0, 3).Sum(Function(i) chart.Series(i).Points.Count)), chart.Titles(0).Text, Find(Of Control)(uc, "grpProjSchedule").Text}
+            End Sub)
+        Assert.Equal({"0", "", "Projected Schedule"}, shown)
+    End Sub
+
     ' CASH > Working > Cash Projection Summary: after a cell's drill-down, unticking GL Bank Balance shows the
     ' summary without the bank balance, the fund's daily flows as before, not the drilled-down flows.
     <Fact>

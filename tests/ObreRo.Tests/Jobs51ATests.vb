@@ -67,4 +67,41 @@ Public Class Jobs51ATests
         Assert.Equal({"466667", "200000", "333333"}, allocated.Select(Function(u) CDec(u).ToString("0")).ToArray())
     End Sub
 
+    ' The same pro-rate fill with the sell grid sorted by units held, largest first: each parcel keeps its
+    ' own share once the fill is recalculated, and its fees of 100 come off the sale's proceeds.
+    <Fact>
+    Public Sub ProRateFillOnASortedGridKeepsEachParcelsShare()
+        SignIn()
+        Dim uc As New UcRBBondTransaction
+        uc.set_Flag(True)
+        Dim parcels As New DataTable("BondPurchaseTrn")
+        OpenTab(uc, "Bond Transaction Screen", Sub()
+                                                   Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 1
+                                                   Dim stock As LookUpEdit = Find(Of LookUpEdit)(uc, "cmbBndStock")
+                                                   stock.EditValue = "MGS2030"
+                                                   Dim leave As Action(Of Control) = Sub(c) GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                                                   leave(stock)
+                                                   Dim price As CalcEdit = Find(Of CalcEdit)(uc, "calcPriceCalc")
+                                                   price.Value = 101.3D
+                                                   leave(price)
+                                                   FendarenServiceRef.FendarenServices.RadarBondService.BndDTwithLimit(parcels, "MGS2030", "S", 2, New Date(2026, 12, 15), "A", False, False)
+                                                   For Each held As Object() In {New Object() {"FUND01", 700000.0}, New Object() {"FUND02", 300000.0}, New Object() {"FUND03", 500000.0}}
+                                                       Dim row As DataRow = parcels.NewRow()
+                                                       row("qFundCode") = held(0)
+                                                       row("TTLUnit") = held(1)
+                                                       row("OtherFees") = 100
+                                                       row("Adjustment") = 0
+                                                       parcels.Rows.Add(row)
+                                                   Next
+                                                   Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcBondPurchase").DataSource = parcels
+                                                   ViewOf(uc, "gcBondPurchase").Columns.ColumnByFieldName("TTLUnit").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                                   Find(Of CalcEdit)(uc, "calcTtlFaceValue").Value = 1000000D
+                                                   Press(uc, "BtnProRateFill")
+                                               End Sub)
+        Assert.Equal({"FUND01 466667", "FUND02 200000", "FUND03 333333"}, parcels.Select().Select(Function(r) r("qFundCode") & " " & CDec(r("AllocateUnit")).ToString("0")).ToArray())
+        For Each r As DataRow In parcels.Rows
+            Assert.Equal(CDbl(r("MarketValue")) + CDbl(r("AccruedInt")) - 100, CDbl(r("Proceed")), 1)
+        Next
+    End Sub
+
 End Class

@@ -123,4 +123,27 @@ Public Class Jobs61CTests
         Assert.Equal({"300", "270", "300", "30", "1155", "Second dividend of Maybank"}, figures(parts(1)))
         Assert.Equal("1", reversed("J61CINC02"))
     End Sub
+
+    ' The sample dividend EVD0001 opened as a cash dividend (SI): other charges typed on a holding's row of the
+    ' preview are taken off its net proceed.
+    <Fact>
+    Public Sub CorporateEventDeclarationPreviewTakesOtherChargesOffTheNetProceed()
+        SignIn()
+        Dim uc As New UcRPCorpEvtDeclaration
+        Dim row As DataRow = Nothing
+        OpenTabCheckingLoad(uc, "Corporate Event Declaration Screen",
+                            Sub()
+                                Dim declareID = Find(Of FendarenLookUpEdit)(uc, "CmbEvtDeclareID")
+                                declareID.SetMyValue("EVD0001")
+                                Leave(declareID)
+                                uc.XtraTabCorpEvt.SelectedTabPage = uc.XtraTabPageCorpEvtPreview
+                                Dim tranCode = Find(Of FendarenLookUpEdit)(uc, "CmbTranCode")
+                                TypeInto(tranCode, "S")
+                                tranCode.EditValue = "SI"
+                                uc.BandedGridViewAfCorp.SetRowCellValue(0, "OthCharges", 5D)
+                                row = CType(uc.GridControlCorp.DataSource, DataTable).Rows(0)
+                            End Sub)
+        Assert.True(CDec(row("GrossProceed")) > 0)
+        Assert.Equal(CDec(row("GrossProceed")) - 5D - CDec(row("Tax")), CDec(row("NetProceed")))
+    End Sub
 End Class

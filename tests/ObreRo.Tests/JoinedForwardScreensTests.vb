@@ -46,6 +46,33 @@ Public Class JoinedForwardScreensTests
                                                    End Sub)
     End Sub
 
+    ' A face value typed positive on a Sell is turned negative, and its settled amount is the one worked out on
+    ' the negative value, as for a face value typed negative.
+    <Fact>
+    Public Sub ForwardAllocationSellTypedPositiveSettlesAsTypedNegative()
+        SignIn()
+        Dim uc As New UcRPCurrencyForward
+        Dim typedNegative As Object = Nothing, typedPositive As Object = Nothing, face As Object = Nothing
+        OpenTab(uc, "Currency Forward Allocation", Sub()
+                                                       WhenShown(Of FormCurrencyFwdHolding)(Sub(dialog)
+                                                                                                Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                                                                Focus(grid, ListedIn(grid, "qMasterID").IndexOf("FWDMSTJ1"))
+                                                                                                Press(dialog, "BtnOK")
+                                                                                            End Sub)
+                                                       Press(uc, "btnListHolding")
+                                                       uc.CalcExRateBnk.Value = 4.5D
+                                                       uc.cmbBuySell.EditValue = "SELL"
+                                                       uc.GridView1.SetRowCellValue(0, "DEV_FaceValue", -1000D)
+                                                       typedNegative = uc.GridView1.GetRowCellValue(0, "SettledAmt")
+                                                       uc.GridView1.SetRowCellValue(0, "DEV_FaceValue", 1000D)
+                                                       typedPositive = uc.GridView1.GetRowCellValue(0, "SettledAmt")
+                                                       face = uc.GridView1.GetRowCellValue(0, "DEV_FaceValue")
+                                                   End Sub)
+        Assert.Equal(-1000D, CDec(face))
+        Assert.NotEqual(0D, CDec(typedNegative))
+        Assert.Equal(CDec(typedNegative), CDec(typedPositive))
+    End Sub
+
     <Fact>
     Public Sub ForwardDealEntryEditLoadsThePickedCloseWithItsFaceValueTurned()
         SignIn()
@@ -87,6 +114,27 @@ Public Class JoinedForwardScreensTests
                                                          Assert.False(myUc.cmbTrnType.Enabled)
                                                          Assert.Equal("", myUc.txtMasterID.Text)
                                                      End Sub)
+    End Sub
+
+    ' Hedged in the pair's second currency, the client rate entered before the reference price waits
+    ' for the price, and the settled amount is worked out once it is entered: (1/4 - 1/5) x 10,000.
+    <Fact>
+    Public Sub ForwardDealEntryClientRateBeforeTheReferencePriceWaitsForThePrice()
+        SignIn()
+        Dim myUc As New UcRPCurrencyForwardBO()
+        Dim before As Decimal = -1, after As Decimal
+        OpenTab(myUc, "Currency Forward Deal Entry", Sub()
+                                                         myUc.cmbCurrPair.SetMyValue("USD/MYR")
+                                                         myUc.cmbHedgeCurr.EditValue = "MYR"
+                                                         myUc.CalcFaceValue.EditValue = 10000D
+                                                         myUc.CalcExRateClient.EditValue = 4D
+                                                         before = myUc.CalcSettledAmt.Value
+                                                         myUc.CalcListRefPrice.EditValue = 5D
+                                                         after = myUc.CalcSettledAmt.Value
+                                                     End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(0D, before)
+        Assert.Equal(500D, after)
     End Sub
 
     Private Shared Sub Focus(ByVal grid As GridControl, ByVal rowHandle As Integer)

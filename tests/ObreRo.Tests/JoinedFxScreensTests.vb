@@ -53,4 +53,35 @@ Public Class JoinedFxScreensTests
                                                         Assert.Equal({1000D, 3000D}, ListedIn(deals, "BuyAmt").Select(Function(a) CDec(a)).OrderBy(Function(a) a).ToArray())
                                                     End Sub)
     End Sub
+
+    ' FX Order, Instruction: a retail buy of USD for MYR (settled in MYR, as the FX instruction form saves
+    ' it) loads as a Buy of USD; ticked together with an executed instruction, none loads.
+    <Fact>
+    Public Sub FxOrderLoadsOnlyPendingInstructionsInTheirOwnDirection()
+        SignIn()
+        For Each ins As String In {"INSFXT1|PENDING", "INSFXT2|EXECUTED"}
+            AppServer.Store.Insert("FoAAAInstructionTrn", "qInstructionID", ins.Split("|"c)(0), "Status", ins.Split("|"c)(1), "Remark", "", "qProductType", "FX", "qFundCode", "FUND01", "qRepresentativeID", "admin", "FX_CurrencyPair", "USD/MYR", "FX_BuyCur", "USD", "FX_SellCur", "MYR", "FX_SettCurrency", "MYR", "FX_BuyRetailAmt", 1000, "FX_SellRetailAmt", 4200, "FX_ExchgRateRetail", 4.2, "TradeDate", New Date(2026, 12, 16), "SettleDate", New Date(2026, 12, 18))
+        Next
+        Dim loaded As New List(Of String)
+        Try
+            Dim myUc As New UcRPFXOrder
+            OpenTab(myUc, "Foreign Exchange Order", Sub()
+                                                       For Each ticked As String In {"INSFXT1,INSFXT2", "INSFXT1"}
+                                                           WhenShown(Of FormInstructionList)(Sub(list)
+                                                                                                 Dim instructions As DataTable = CType(Find(Of GridControl)(list, "Grid_Data").DataSource, DataTable)
+                                                                                                 For Each id As String In ticked.Split(","c)
+                                                                                                     instructions.Select("qInstructionID = '" & id & "'")(0)("Select") = True
+                                                                                                 Next
+                                                                                                 Press(list, "BtnOK")
+                                                                                             End Sub)
+                                                           Press(myUc, "btnInstruction")
+                                                           loaded.Add(String.Join("|", ShownIn(ViewOf(myUc, "GridControl1"), "qInstructionID").Where(Function(id) id <> "")) & "|" & Find(Of Control)(myUc, "cmbTranType1").Text & "|" & Find(Of Control)(myUc, "cmbCurr1").Text)
+                                                       Next
+                                                   End Sub)
+        Finally
+            AppServer.Store.Delete("FoAAAInstructionTrn", "qProductType", "FX")
+        End Try
+        Assert.Contains("Status must be PENDING", Messages)
+        Assert.Equal({"||", "INSFXT1|" & MainMdl.MYLanguage.Str_Buy & "|USD"}, loaded.ToArray())
+    End Sub
 End Class

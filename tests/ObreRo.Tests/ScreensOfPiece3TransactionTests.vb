@@ -579,6 +579,35 @@ Public Class ScreensOfPiece3TransactionTests
         Assert.Equal("SS|FUND02|5347|BRK01|" & parcelID & "|-1000|11", sale)
     End Sub
 
+    ' A listed short sell, loaded for editing and staged again, keeps the master ID of its parcel.
+    <Fact>
+    Public Sub EquityDealEntryRestagesALoadedShortSellWithItsMasterID()
+        SignIn()
+        Dim stored As DataTable = AppServer.Store.Table("BoAAAPositionTrn")
+        Dim shortSell As DataRow = stored.NewRow()
+        shortSell.ItemArray = stored.Select("qEventTrxID = 'J45CEQT01'")(0).ItemArray
+        shortSell("qEventTrxID") = "EQTSY01" : shortSell("qTrnCode") = "SY" : shortSell("UnitFaceValue") = -500 : shortSell("qMasterID") = "MSTSY01"
+        stored.Rows.Add(shortSell)
+        Dim oUC As New UcRPEQTDealEntryScr
+        Dim restaged As String = Nothing
+        Try
+            OpenTabCheckingLoad(oUC, "Equity Deal Entry Screen", Sub()
+                                                     Press(oUC, "BtnEntry")
+                                                     Find(Of DateEdit)(oUC, "DtpTradeDate").EditValue = #12/1/2026#
+                                                     Press(oUC, "BtnSearch")
+                                                     Dim view = ViewOf(oUC, "GridMst")
+                                                     view.FocusedRowHandle = ShownIn(view, "qEventTrxID").IndexOf("EQTSY01")
+                                                     DoubleClickGrid(Find(Of GridControl)(oUC, "GridMst"))
+                                                     Press(oUC, "BtnSaveToGrid")
+                                                     Dim deals As DataTable = CType(Find(Of GridControl)(oUC, "GridMst").DataSource, DataTable)
+                                                     restaged = String.Join("|", deals.Rows.Cast(Of DataRow)().Where(Function(r) Convert.ToString(r("qEventTrxID")) = "EQTSY01").Select(Function(r) r("qTrnCode") & ":" & Convert.ToString(r("qMasterID"))))
+                                                 End Sub)
+        Finally
+            stored.Rows.Remove(shortSell)
+        End Try
+        Assert.Equal("SY:MSTSY01", restaged)
+    End Sub
+
     <Fact>
     Public Sub RollTransactionAsksBeforeRollingARangeLongerThanTheThresholdAndStopsWhenCancelled()
         SignIn()

@@ -888,6 +888,24 @@ Public Class ScreensOfPiece5Tests
                 End Sub)
     End Sub
 
+    ' Omnibus Placement Editing, a counterparty picked (its text not highlighted): Load Placement lists
+    ' that counterparty's placements only, here none.
+    <Fact>
+    Public Sub OmnibusPlacementEditingLoadsThePlacementsOfTheCounterpartyPicked()
+        SignIn()
+        Dim UC As New UcRCOmnibusPlacementEdit()
+        OpenTab(UC, "Omnibus Placement Editing",
+                Sub()
+                    Find(Of DevExpress.XtraEditors.DateEdit)(UC, "dtMaturityDate").DateTime = New Date(2027, 3, 24)
+                    Dim counterparty As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(UC, "CmbFI")
+                    counterparty.SetMyValue("CUST01")
+                    counterparty.DeselectAll()
+                    Press(UC, "btnLoadAll")
+                    Assert.Empty(ShownIn(ViewOf(UC, "gcDetail"), "qCshTrnID"))
+                    Assert.Contains(FendarenMultilingual.Class_EN_US.Str_NoDataFound, Messages)
+                End Sub)
+    End Sub
+
     ' REPORT > User Report: a report whose template asks a yes/no parameter, double-clicked, asks for it
     ' with a check box holding the template's unticked value, beside its other parameters.
     <Fact>

@@ -546,6 +546,20 @@ Public Class ScreensOfPiece6Tests
         Assert.Contains("BNK01", exported)
     End Sub
 
+    ' Private Banking > Dash Board: the equity instructions show their status as the others do, the
+    ' pending one in queue and the allocated one as order taken.
+    <Fact>
+    Public Sub DashBoardShowsTheStatusOfEquityInstructions()
+        SignIn()
+        Dim uc As New UcRPBDashBoard
+        Dim statuses As String() = Nothing
+        OpenTab(uc, "Dash Board", Sub()
+                                      uc.BtnRefresh.PerformClick()
+                                      statuses = CType(uc.GridDash.DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("ProductType")) = "EQT" AndAlso CDbl(r("AlloPrice")) <> 0).Select(Function(r) CStr(r("StockCode")).Split(" "c)(0) & " " & Convert.ToString(r("Status"))).OrderBy(Function(s) s).ToArray()
+                                  End Sub)
+        Assert.Equal({"1155 IN QUEUE", "5347 ORDER TAKEN"}, statuses)
+    End Sub
+
     ' Property > Buy | Sell: a purchase with nothing keyed is not saved; a new property bought is
     ' stored as a property and as a security of the PRO product type, and the screen is cleared; the
     ' fund now holds it (a PB transaction), so a sale lists it; sold (PS), it is listed no more.

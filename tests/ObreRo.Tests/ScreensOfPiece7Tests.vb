@@ -192,6 +192,29 @@ Public Class ScreensOfPiece7Tests
         Assert.Equal(4.29, CDbl(changed("MDuration")), 2)
     End Sub
 
+    ' PORTFOLIO > Bond Analytics, Optimise: target percentages keyed in the category grid that do not
+    ' add up to 100% are refused.
+    <Fact>
+    Public Sub BondAnalyticsOptimiseRefusesTargetsKeyedThatMissAHundredPercent()
+        SignIn()
+        Dim bond As New ObreRo.UcRPBondAnalytics
+        OpenTab(bond, "Bond Analytics", Sub()
+                                            Application.DoEvents()
+                                            Dim fundCode = Find(Of FendarenControls.FendarenLookUpEdit)(bond, "cmbFundCode")
+                                            fundCode.SetMyValue("FUND02")
+                                            GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fundCode, {EventArgs.Empty})
+                                            Find(Of FendarenControls.FendarenLookUpEdit)(bond, "cmbBenchmarkCode").SetMyValue("BENCHM01")
+                                            Find(Of DevExpress.XtraEditors.DateEdit)(bond, "dtpStartDate").DateTime = New Date(2026, 6, 30)
+                                            Find(Of DevExpress.XtraEditors.DateEdit)(bond, "dtpEndDate").DateTime = New Date(2026, 12, 14)
+                                            Press(bond, "btnRefresh")
+                                            Press(bond, "btnOptimise")
+                                            bond.calcTargetPerc.EditValue = 0.5
+                                            bond.gvOpType.SetRowCellValue(0, "TargetPerc", 0.5)
+                                            AllControls(bond.fpOptimise).OfType(Of Button).First(Function(b) b.Text = "Optimise").PerformClick()
+                                        End Sub)
+        Assert.Equal({"Target Percentage must be 100%"}, Messages.ToArray())
+    End Sub
+
     ' PORTFOLIO > GST Client Wizard: New without a client code saves nothing and keeps the wizard
     ' open; with one the client is saved and listed; Edit changes its contact person.
     <Fact>

@@ -351,6 +351,27 @@ Public Class ScreensOfPiece8Tests
                                       End Sub)
     End Sub
 
+    ' A pool fund with no components, focused after one that has them, totals zero, not the totals of
+    ' the fund shown before (which Upload would send for it).
+    <Fact>
+    Public Sub CashPoolFundWithoutComponentsTotalsZero()
+        SignIn()
+        AppServer.Store.Insert("CashPoolFund", "qFundCode", "FUND04", "FundName", "Asia Pacific Unit Trust Fund", "Price", 1.5, "PricingCurrency", "MYR", "S_Name", "CashPoolFund4")
+        Dim ucTemp As New UcRCCashPoolFund
+        Try
+            Tab(ucTemp, "Cash Pool Fund", Sub()
+                                              Press(ucTemp, "btnLoad")
+                                              Assert.Equal("55,500.00", Find(Of Control)(ucTemp, "lcCashAvailable").Text)
+                                              Dim pools As GridControl = Find(Of GridControl)(ucTemp, "gcPoolFund")
+                                              CType(pools.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(pools, "qFundCode").IndexOf("FUND04")
+                                              Assert.Equal("FUND04", Find(Of Control)(ucTemp, "lcFundCode").Text)
+                                              Assert.Equal({"0.00", "0.0000", "0.00"}, {"lcCashAvailable", "lcUnit", "lcAmount"}.Select(Function(n) Find(Of Control)(ucTemp, n).Text).ToArray())
+                                          End Sub)
+        Finally
+            AppServer.Store.Delete("CashPoolFund", "qFundCode", "FUND04")
+        End Try
+    End Sub
+
     ' ---- Portfolio: Xenos integration ----
 
     <Fact>
@@ -820,6 +841,19 @@ Public Class ScreensOfPiece8Tests
                                                            Press(ucTemp, "btnSave")
                                                            Assert.Contains(MainMdl.MYLanguage.Str_RecordsSaved, Messages)
                                                        End Sub)
+    End Sub
+
+    ' A pre-acquisition amount typed alone enters the net proceeds: 50 gives -50.
+    <Fact>
+    Public Sub MultipurposeNetProceedsFollowThePreAcquisitionAmount()
+        SignIn()
+        Dim ucTemp As New UcRPMultipurposeTran
+        Dim net As String = Nothing
+        Tab(ucTemp, "Multipurpose Transaction Screen", Sub()
+                                                           Find(Of BaseEdit)(ucTemp, "txtPreAcq").EditValue = "50"
+                                                           net = Find(Of BaseEdit)(ucTemp, "txtSCNetProceed").Text
+                                                       End Sub)
+        Assert.Equal(-50D, CDec(net))
     End Sub
 
     ' ---- Agency: process sequence ----

@@ -53,6 +53,45 @@ Public Class SqlTextScreensTests
         Assert.Single(AppServer.Store.Table("aaAAASqlEnqSdf").Select("qEnqScriptID = '" & template & "'"))
     End Sub
 
+    ' PORTFOLIO > Setting > Enquiry, by data source: a condition on a fund name holding "And" lists that
+    ' fund; the condition is split only at the And joining two conditions.
+    <Fact>
+    Public Sub EnquiryListsTheFundOfAConditionWhoseNameHoldsAnd()
+        SignIn()
+        Dim code As String = "SQA" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpperInvariant()
+        AppServer.Store.Insert("aaAAAFundSdf", "qFundCode", code, "FundName", "Andalas Growth Fund")
+        Dim oUC As New UcRPEnquiry
+        Dim listed As List(Of String) = Nothing
+        Try
+            OpenTab(oUC, "Enquiry Screen",
+                    Sub()
+                        Find(Of DevExpress.XtraEditors.ComboBoxEdit)(oUC, "CmbSelectType").SelectedIndex = 1
+                        Find(Of FendarenControls.FendarenLookUpEdit)(oUC, "CmbItem").SetMyValue("FUNDS")
+                        WhenShown(Of Form)(Sub(query)
+                                               WhenShown(Of Form)(Sub(editor)
+                                                                      Find(Of TextBox)(editor, "txtFilter").Text = "[FundName] = 'Andalas Growth Fund'"
+                                                                      Press(editor, "btnOK")
+                                                                  End Sub, Function(f) f.Name = "FilterEditor")
+                                               Click(Find(Of Control)(query, "picEditFilter"))
+                                               Click(Find(Of Control)(query, "picEditFilterOK"))
+                                           End Sub, Function(f) f.Controls.ContainsKey("grpQueryText"))
+                        Dim grid As DevExpress.XtraGrid.GridControl = Find(Of DevExpress.XtraGrid.GridControl)(oUC, "gridResult")
+                        Dim columnsOnly As Object = grid.DataSource
+                        Press(oUC, "btnEnquiry")
+                        Dim until As Date = Date.Now.AddSeconds(60)
+                        While grid.DataSource Is columnsOnly AndAlso Date.Now < until
+                            Application.DoEvents()
+                            Threading.Thread.Sleep(20)
+                        End While
+                        listed = ListedIn(grid, "qFundCode")
+                    End Sub)
+        Finally
+            Dim funds As DataTable = AppServer.Store.Table("aaAAAFundSdf")
+            funds.Rows.Remove(funds.Select("qFundCode = '" & code & "'")(0))
+        End Try
+        Assert.Equal({code}, listed.ToArray())
+    End Sub
+
     ' PORTFOLIO > Setting > General SDF Wizard > Country: a country added through the record form (New)
     ' is listed and stored, its name changed through the form (the row double-clicked) is listed
     ' changed, and the country deleted on the grid is gone from it and from the store.
