@@ -357,9 +357,6 @@ Partial Public Class UcRCBoCashPlacement
 
                                         End If
 
-                                        ' Compliance is notified per breached row once all rows
-                                        ' are built, before UploadPlacement runs.
-
                                     Else
 
                                         drPlacement.Uploaded = "F"
@@ -409,6 +406,8 @@ Partial Public Class UcRCBoCashPlacement
                 Next
 
                 ' This is reached only after every selected row was built without an early exit.
+                ' Compliance is notified per breached row once all rows are built, before
+                ' UploadPlacement runs.
                 For Each drBreachAprTran In DTBreachAprTrn.Rows
                     SendBreachRequestNotification(drBreachAprTran.qBreachID, "CSH", drBreachAprTran.qFundCode, drBreachAprTran.qStockCode)
                 Next

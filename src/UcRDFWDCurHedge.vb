@@ -330,8 +330,8 @@ Public Class UcRDFWDCurHedge
             If e.Column.FieldName = "TargetHedgeRatio" Then
                 ' Recomputes from cover minus market value times the target ratio, not from
                 ' HedgeNeeded. Example: cover 200,000, MVSC 1,000,000, target 0.5 gives -300,000,
-                ' so OrderAmt is 300,000. With Round to 1000, -400,500 floors to -401,000, giving
-                ' 401,000.
+                ' so OrderAmt is 300,000. With Round to 1000, -300,500 floors to -301,000, giving
+                ' 301,000.
                 DTCurHedge(iCurHedgeRN).Item("OrderAmt") = -RoundOrderAmt(DTCurHedge(iCurHedgeRN).Item("HedgeCover") - (DTCurHedge(iCurHedgeRN).Item("MVSC") * DTCurHedge(iCurHedgeRN).Item("TargetHedgeRatio")))
             End If
             If e.Column.FieldName = "qCurrencyPair" Then

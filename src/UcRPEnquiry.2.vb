@@ -359,22 +359,7 @@ Partial Public Class UcRPEnquiry
                     gridResult.Invoke(Sub() gridResult.DataSource = DsQuery.Tables(0))
                 End If
             ElseIf actionStr.Equals("convert") Then
-                gridResult.Invoke(Sub()
-                                      If Not chkRawData.Checked Then
-                                          For Each clm In GCGridView.Columns
-                                              clm.Caption = ConvertReportColumnHeader(clm.FieldName)
-                                          Next
-                                      Else
-                                          For Each clm In GCGridView.Columns
-                                              clm.Caption = clm.FieldName
-                                              Select Case UCase(clm.ColumnType.Name)
-                                                  Case "DATETIME"
-                                                      clm.DisplayFormat.FormatType = FormatType.DateTime
-                                                      clm.DisplayFormat.FormatString = "dd-MMM-yyyy HH:mm:ss"
-                                              End Select
-                                          Next
-                                      End If
-                                  End Sub)
+                gridResult.Invoke(Sub() ConvertGridCaptions())
             End If
         Else
 
@@ -385,24 +370,28 @@ Partial Public Class UcRPEnquiry
             ElseIf actionStr.Equals("load") Then
                 gridResult.DataSource = DsQuery.Tables(0)
             ElseIf actionStr.Equals("convert") Then
-                If Not chkRawData.Checked Then
-                    For Each clm In GCGridView.Columns
-                        clm.Caption = ConvertReportColumnHeader(clm.FieldName)
-                    Next
-                Else
-                    For Each clm In GCGridView.Columns
-                        clm.Caption = clm.FieldName
-                        Select Case UCase(clm.ColumnType.Name)
-                            Case "DATETIME"
-                                clm.DisplayFormat.FormatType = FormatType.DateTime
-                                clm.DisplayFormat.FormatString = "dd-MMM-yyyy HH:mm:ss"
-                        End Select
-                    Next
-                End If
+                ConvertGridCaptions()
             End If
 
         End If
 
+    End Sub
+
+    Private Sub ConvertGridCaptions()
+        If Not chkRawData.Checked Then
+            For Each clm In GCGridView.Columns
+                clm.Caption = ConvertReportColumnHeader(clm.FieldName)
+            Next
+        Else
+            For Each clm In GCGridView.Columns
+                clm.Caption = clm.FieldName
+                Select Case UCase(clm.ColumnType.Name)
+                    Case "DATETIME"
+                        clm.DisplayFormat.FormatType = FormatType.DateTime
+                        clm.DisplayFormat.FormatString = "dd-MMM-yyyy HH:mm:ss"
+                End Select
+            Next
+        End If
     End Sub
     Private Sub BackgroundWorkerData_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerData.DoWork
         If BackgroundWorkerData.CancellationPending Then

@@ -323,16 +323,10 @@ Partial Public Class UcRPFXDealEntry
 
                 'Output result
                 If bSameCurrency Then
-                    ' Every instruction's status is tested, so any non-PENDING row stops the
-                    ' load before any grid row is added.
                     For n = 0 To dtFXInstruction.Rows.Count - 1
-                        If dtFXInstruction(n).Status <> "PENDING" Then
-                            MessageBox.Show("Status must be PENDING", MYLanguage.Hdr_Validation, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                            Exit Sub
-                        End If
-                    Next
-                    For n = 0 To dtFXInstruction.Rows.Count - 1
-                        If dtFXInstruction(0).Status <> "PENDING" Then
+                        ' Every instruction's status is tested, so any non-PENDING row stops the
+                        ' load before any grid row is added.
+                        If dtFXInstruction.Select("Status <> 'PENDING'").Length > 0 Then
                             MessageBox.Show("Status must be PENDING", MYLanguage.Hdr_Validation, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If

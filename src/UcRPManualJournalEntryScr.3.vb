@@ -252,34 +252,35 @@ Partial Public Class UcRPManualJournalEntryScr : Inherits DevExpress.XtraEditors
                 XtraMessageBox.Show(MYLanguage.Str_EditLedgerEntry, MYLanguage.Str_Reminder, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 Dim sFundCode As String = GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "FundCode")
+                Dim drFocused As DataRow = GridView.GetDataRow(GridView.FocusedRowHandle)
                 ' When the focused row has no fund code, there is nothing to load.
                 If sFundCode = String.Empty Then
                     Return
-                ElseIf GridView.GetDataRow(GridView.FocusedRowHandle).Item("Currency") = CmbCurrency.EditValue Then
-                    CmbAccountCode.SetMyValue(GridView.GetDataRow(GridView.FocusedRowHandle).Item("GL"))
-                    cmbAssetAccCode.SetMyValue(GridView.GetDataRow(GridView.FocusedRowHandle).Item("AssetAccCode"))
-                    mmDescription.Text = GridView.GetDataRow(GridView.FocusedRowHandle).Item("Description")
+                ElseIf drFocused.Item("Currency") = CmbCurrency.EditValue Then
+                    CmbAccountCode.SetMyValue(drFocused.Item("GL"))
+                    cmbAssetAccCode.SetMyValue(drFocused.Item("AssetAccCode"))
+                    mmDescription.Text = drFocused.Item("Description")
 
                     ' A debit of zero is treated as a credit line.
-                    If GridView.GetDataRow(GridView.FocusedRowHandle).Item("Debit") > 0 Then
+                    If drFocused.Item("Debit") > 0 Then
                         CmbLedgerType.SelectedIndex = 0
-                        calAmount.Value = GridView.GetDataRow(GridView.FocusedRowHandle).Item("Debit")
+                        calAmount.Value = drFocused.Item("Debit")
                     Else
                         CmbLedgerType.SelectedIndex = 1
-                        calAmount.Value = GridView.GetDataRow(GridView.FocusedRowHandle).Item("Credit")
+                        calAmount.Value = drFocused.Item("Credit")
                     End If
 
                     ' A suspense line keeps its full GLCode so that re-adding it takes the sGLCode
                     ' branch. Any other line clears sGLCode so the GLCode is rebuilt from the
                     ' editors.
-                    If GridView.GetDataRow(GridView.FocusedRowHandle).Item("GL") = "999999" Then
-                        sGLCode = GridView.GetDataRow(GridView.FocusedRowHandle).Item("GLCode")
+                    If drFocused.Item("GL") = "999999" Then
+                        sGLCode = drFocused.Item("GLCode")
                     Else
                         sGLCode = ""
                     End If
 
                     ' The row is removed only after its values are copied into the editors.
-                    GridView.GetDataRow(GridView.FocusedRowHandle).Delete()
+                    drFocused.Delete()
                     CalculateChecking()
                     CmbAccountCode.Focus()
                 Else
