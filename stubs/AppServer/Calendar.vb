@@ -4,12 +4,13 @@ Public Module Calendar
 
     ''' <summary>
     ''' The business date of the cycle: the BizDate of its _aaAAACycleSdf row (today when none),
-    ''' moved by offset working days (-1 the last business date).
+    ''' or the next working day where that day falls on a weekend, moved by offset working days
+    ''' (-1 the last business date).
     ''' </summary>
     Public Function BizDate(ByVal cycle As Integer, ByVal offset As Integer) As Date
         Dim text As String = If(Store.Find("BoBizDate", "_aaAAACycleSdf", "qCycle", cycle.ToString()), "")
         Dim day As Date = If(text = "", Date.Today, CDate(Store.ToType(text, GetType(Date))))
-        Return AddWorkDays(day, offset)
+        Return AddWorkDays(AddWorkDays(day, 0), offset)
     End Function
 
     ''' <summary>The date moved by that many working days (0: the date itself, or the next working day).</summary>
