@@ -237,9 +237,11 @@ Public Class UcRPPortHoldingMatch
             FormWaiting.Close()
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
 
-                xlApp.DisplayAlerts = False
-                xlApp.ActiveWorkbook.Close(False)
-                xlApp.Quit()
+                If xlApp IsNot Nothing Then
+                    xlApp.DisplayAlerts = False
+                    If xlApp.ActiveWorkbook IsNot Nothing Then xlApp.ActiveWorkbook.Close(False)
+                    xlApp.Quit()
+                End If
                 Throw
             End If
         End Try
@@ -259,9 +261,9 @@ Public Class UcRPPortHoldingMatch
             sStringArray = v_sSourceString.Split(New String() {"_"}, StringSplitOptions.RemoveEmptyEntries)
 
             If sStringArray.Length = 3 Then
-                ' And evaluates both sides, so Substring(0, 8) runs even when the BIC differs. A
-                ' third part shorter than 8 characters throws and goes to the exception policy.
-                If sStringArray(1).ToUpper = v_sBroker_BIC.ToUpper And sStringArray(2).Substring(0, 8) = v_sBizDateString Then
+                ' The date is compared only when the BIC matches. A third part shorter than 8
+                ' characters does not match.
+                If sStringArray(1).ToUpper = v_sBroker_BIC.ToUpper AndAlso sStringArray(2).Length >= 8 AndAlso sStringArray(2).Substring(0, 8) = v_sBizDateString Then
                     Return True
                 Else
                     Return False
@@ -330,6 +332,7 @@ Public Class UcRPPortHoldingMatch
                     ' been sent to the service.
                     If DTExcelCol.Rows.Count = 0 Then
                         MessageBox.Show("Excel column did not set up for custodian " & sCode, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        CloseExcel()
                         Return
                     End If
 
@@ -370,6 +373,7 @@ Public Class UcRPPortHoldingMatch
                             DTExtRow.ExtUFV = xlApp.Range(sUFV & X).Value
                         Catch exc As Exception
                             MessageBox.Show("Column L Net Quantity should be in number format.Kindly check the value at row " & X, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            CloseExcel()
 
                             Return
 
@@ -383,6 +387,7 @@ Public Class UcRPPortHoldingMatch
                             DTExt.Rows.Add(DTExtRow)
                         Catch exc As Exception
                             MessageBox.Show("Duplicate record at row " & X, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            CloseExcel()
                             Return
 
                         End Try
@@ -395,6 +400,7 @@ Public Class UcRPPortHoldingMatch
                     xlApp.ActiveWorkbook.Close(False)
                     xlApp.Quit()
                     ReleaseObject(xlApp)
+                    xlApp = Nothing
                     ' ================================================================ End Excel Content ================================================================================
                     FendarenServices.MatchingEngineService.UpdatePHMExtRec(DTExt)
 
@@ -453,10 +459,7 @@ Public Class UcRPPortHoldingMatch
             GridViewMatch.BestFitColumns()
 
         Catch ex As Exception
-            xlApp.Visible = False
-            xlApp.ActiveWorkbook.Close(False)
-            xlApp.Quit()
-            ReleaseObject(xlApp)
+            CloseExcel()
 
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -507,6 +510,16 @@ Public Class UcRPPortHoldingMatch
         Finally
             GC.Collect()
         End Try
+    End Sub
+
+    Private Sub CloseExcel()
+        If xlApp IsNot Nothing Then
+            xlApp.Visible = False
+            If xlApp.ActiveWorkbook IsNot Nothing Then xlApp.ActiveWorkbook.Close(False)
+            xlApp.Quit()
+            ReleaseObject(xlApp)
+            xlApp = Nothing
+        End If
     End Sub
 
     Private Sub PrintPreview()
@@ -597,6 +610,7 @@ Public Class UcRPPortHoldingMatch
                 End If
             End If
         Catch ex As Exception
+            bChk = True
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
