@@ -10,7 +10,7 @@ Imports DevExpress.XtraGrid.Columns
 Imports System.Resources
 
 Public Class UcRPPriceChangeCheck
-    Dim Excel2 As Excel.Application = New Excel.Application
+    Dim Excel2 As Excel.Application
     Dim dt As DsProGenBo.pPriceChangeCheckDataTable = New DsProGenBo.pPriceChangeCheckDataTable
     Dim dtt As DsProGenBo.pGetLimitPercentageDataTable = New DsProGenBo.pGetLimitPercentageDataTable
     Dim UTFlag As Short = 1
@@ -200,7 +200,7 @@ Public Class UcRPPriceChangeCheck
 
     Private Sub FillGrid()
 
-        Dim FundCode As String = cmbFundCode.SelectedText
+        Dim FundCode As String = Convert.ToString(cmbFundCode.EditValue)
 
         ' An empty fund selection is sent as Nothing instead of an empty string.
         If FundCode.Length = 0 Then
