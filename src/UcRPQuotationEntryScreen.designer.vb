@@ -87,7 +87,6 @@ Partial Class UcRPQuotationEntryScreen
         'Col_qQuotationID
         '
         Me.Col_qQuotationID.Caption = "Quotation ID"
-        Me.Col_qQuotationID.ColumnEdit = Me.RepoBtnDelete
         Me.Col_qQuotationID.FieldName = "qQuotationID"
         Me.Col_qQuotationID.Name = "Col_qQuotationID"
         Me.Col_qQuotationID.OptionsColumn.AllowEdit = False
