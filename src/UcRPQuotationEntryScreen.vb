@@ -264,6 +264,7 @@ Public Class UcRPQuotationEntryScreen
             Else
                 LoadData()
             End If
+            control.Dispose()
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -313,7 +314,7 @@ Public Class UcRPQuotationEntryScreen
         Try
             Dim m_currentRowHandle As Integer = GridViewData.FocusedRowHandle 'Gets the row handle First
             Dim m_dtQuotation_Check As New RS_SDFGeneral.dsSDFGeneral.FoAAAQuotationTrnDataTable
-            m_dtQuotation_Check = FendarenServices.SDFGeneralService.GetDataByStockcodeProductTypeCPcode(GridViewData.GetRowCellValue(m_currentRowHandle, "qStockCode").ToString, CmbProductType.Text, GridViewData.GetRowCellValue(m_currentRowHandle, "qCPCode").ToString)
+            m_dtQuotation_Check = FendarenServices.SDFGeneralService.GetDataByStockcodeProductTypeCPcode(GridViewData.GetRowCellValue(m_currentRowHandle, "qStockCode").ToString, If(CmbProductType.EditValue = "ALL", GridViewData.GetRowCellValue(m_currentRowHandle, "qProductType").ToString, CmbProductType.Text), GridViewData.GetRowCellValue(m_currentRowHandle, "qCPCode").ToString)
 
             If m_dtQuotation_Check.Rows.Count > 0 Then
                 ' Only the first match is compared. A match with the same ID is the edited row
