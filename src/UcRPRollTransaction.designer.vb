@@ -619,6 +619,7 @@ Partial Class UcRPRollTransaction
         ConditionValidationRule56.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
         ConditionValidationRule56.ErrorText = "This value is not valid"
         Me.dvpBndVal.SetValidationRule(Me.dtpStartdate, ConditionValidationRule56)
+        ConditionValidationRule57.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
         ConditionValidationRule57.ErrorText = "This value is not valid"
         Me.dvpDEV.SetValidationRule(Me.dtpStartdate, ConditionValidationRule57)
         ConditionValidationRule58.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
