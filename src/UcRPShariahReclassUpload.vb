@@ -59,7 +59,7 @@ Public Class UcRPShariahReclassUpload
         Try
             ' The designer sets ShowDropDown to Never, so the list opens only here, and the lookup
             ' data is reloaded on every press.
-            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph Then
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo OrElse e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
                 LoadCmbCtrl(sender)
                 ' This is a late-bound call on Object, so it depends on Option Strict being off.
                 sender.showpopup()
@@ -127,6 +127,7 @@ Public Class UcRPShariahReclassUpload
 
 
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
