@@ -93,6 +93,8 @@ Partial Public Class UcRPSimpleSettlement
             ShowWaitForm(False)
 
         Catch ex As Exception
+            ShowWaitForm(False)
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         Finally
             ShowWaitForm(False)
         End Try
@@ -442,7 +444,7 @@ Partial Public Class UcRPSimpleSettlement
                     If SelectedFundCurrency = "" Then
                         SelectedFundCurrency = FendarenServices.UtilityService.GetFundCurrency(GridView1.GetRowCellValue(i, "qFundCode"))
                     Else
-                        If SelectedFundCurrency <> FendarenServices.UtilityService.GetFundCurrency(GridView1.GetRowCellValue(i, "qFundCode")) Then
+                        If Not SelectedFundCurrency.Split(","c).Contains(FendarenServices.UtilityService.GetFundCurrency(GridView1.GetRowCellValue(i, "qFundCode"))) Then
                             SelectedFundCurrency += "," & FendarenServices.UtilityService.GetFundCurrency(GridView1.GetRowCellValue(i, "qFundCode"))
                         End If
                     End If
@@ -457,7 +459,7 @@ Partial Public Class UcRPSimpleSettlement
     Private Sub btnListTran_Click(sender As Object, e As EventArgs) Handles btnListTran.Click, btnRefresh.Click
         ' Index 0 lists unsettled trades; any other index lists settled trades for reversal.
         If CmbAction.SelectedIndex = 0 Then ' Settlement
-            If CmbProductType.SelectedText = "SBL" Then
+            If CmbProductType.Text = "SBL" Then
                 ShowWaitForm(True)
                 ' The SBL interest roll runs before the load, so the list is fetched after the
                 ' roll.
@@ -466,7 +468,7 @@ Partial Public Class UcRPSimpleSettlement
                 ShowWaitForm(False)
             End If
 
-            If CmbProductType.SelectedText = "FRX" Then
+            If CmbProductType.Text = "FRX" Then
                 ChkForex.Enabled = False
             Else
                 ChkForex.Enabled = True
