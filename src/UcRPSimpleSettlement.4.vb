@@ -217,7 +217,7 @@ Partial Public Class UcRPSimpleSettlement
                     ' A*B*C uses B here and C for qBankAccNo2, so at least two segments are needed
                     ' here and three below.
                     Dim f = GridView1.GetRowCellValue(e.RowHandle, "qStockCode").ToString.Split("*"c)
-                    Dim CP = GridView1.GetRowCellValue(e.RowHandle, "qFundCode").ToString
+                    Dim CP = GridView1.GetRowCellValue(e.RowHandle, "PaymentEntity").ToString
                     Dim Fund = GridView1.GetRowCellValue(e.RowHandle, "qFundCode").ToString
                     ' The result lists the accounts of the fund's local or foreign payment entity
                     ' in that currency, a 'DF' row, and the accounts held directly under the code.
@@ -250,7 +250,7 @@ Partial Public Class UcRPSimpleSettlement
             ' third stock-code segment.
             If e.Column.FieldName = "qBankAccNo2" AndAlso GridView1.GetRowCellValue(e.RowHandle, "PaymentEntity").ToString <> "" Then
                 Dim f = GridView1.GetRowCellValue(e.RowHandle, "qStockCode").ToString.Split("*"c)
-                Dim CP = GridView1.GetRowCellValue(e.RowHandle, "qFundCode").ToString
+                Dim CP = GridView1.GetRowCellValue(e.RowHandle, "PaymentEntity").ToString
                 Dim Fund = GridView1.GetRowCellValue(e.RowHandle, "qFundCode").ToString
                 Dim sql = "select B.qBankAccNo,B.qCPCode from aaAAAFundSdf F inner join aaAAABankAccountSdf B on F.PaymentEntityLoc=B.PaymentEntity or F.PaymentEntityFor=B.PaymentEntity " & _
                           "where F.qFundCode = '" & Fund.Replace("'", "''") & "' and B.qCurrencyCode='" & f(2).Replace("'", "''") & "' UNION ALL Select 'DF','DF' UNION " & _
@@ -301,16 +301,17 @@ Partial Public Class UcRPSimpleSettlement
                 Next
                 GridView1.BestFitColumns()
             Else
-                ' View row i is used directly as DTSett row i, which holds only while the reversal
-                ' view is neither sorted nor filtered.
+                ' View row handles are mapped to DTSett indexes, because the reversal view may be
+                ' sorted or filtered.
                 For i = 0 To GridViewReversal.RowCount - 1
-                    DTSett(i).SelectionHidden = chkSelectAll.CheckState
+                    iDatasourceRowIndex = GridViewReversal.ViewRowHandleToDataSourceIndex(i)
+                    DTSett(iDatasourceRowIndex).SelectionHidden = chkSelectAll.CheckState
                     If Not chkSelectAll.Checked Then
                         ' Unticking stamps the fixed date 1-Jan-3000; ticking stamps the business
                         ' date.
-                        DTSett(i).RevDate = CDate("1-Jan-3000")
+                        DTSett(iDatasourceRowIndex).RevDate = CDate("1-Jan-3000")
                     Else
-                        DTSett(i).RevDate = dtBizDate
+                        DTSett(iDatasourceRowIndex).RevDate = dtBizDate
                     End If
                 Next
                 For Each rowDT As DataRow In DTSett.Rows
