@@ -133,8 +133,9 @@ Partial Public Class UcRPSimpleSettlement
             ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Left Then
                 Select Case UCase(sender.Name)
                     Case "CMBCURRPAIR"
-                        Dim frm As New FormCurrencyPairSdf
-                        frm.ShowDialog()
+                        Using frm As New FormCurrencyPairSdf
+                            frm.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception

@@ -123,6 +123,7 @@ Partial Public Class UcRPSimpleSettlement
             Me.Cursor = Cursors.WaitCursor
             FormActionForex.ShowDialog()
             DTForex = FormActionForex.ReturnForexDT
+            FormActionForex.Dispose()
 
             ' Unticking ChkForex re-runs its handler, which clears the label and disables the
             ' forex inputs, so the message below must be set after it.
