@@ -79,7 +79,9 @@ Public Class UcRPTradingLoss
             ' again.
             btnSave.Enabled = False
         Catch ex As Exception
-
+            If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
+                Throw
+            End If
         End Try
     End Sub
 
@@ -108,8 +110,8 @@ Public Class UcRPTradingLoss
                     Dim dr As DataRow = dtList(grdVTrn.FocusedRowHandle)
                     qEventTrxID.EditValue = dr.Item("qBndTrnID")
                 Case "CHK"
-                    Dim dr As DataRow = dtList(grdVTrn.FocusedRowHandle)
                     If dtList.Rows.Count = 0 Then Exit Function
+                    Dim dr As DataRow = dtList(grdVTrn.FocusedRowHandle)
             End Select
             sReturn = True
         Catch ex As Exception
