@@ -194,8 +194,9 @@ Public Class UcRPTradingLoss
                 LoadCMB(sender)
                 sender.ShowPopup()
             ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Left Then
-                Dim formStock As New FormStockWizard
-                formStock.ShowDialog()
+                Using formStock As New FormStockWizard
+                    formStock.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then

@@ -85,7 +85,7 @@ Public Class UcRPTradingLossApproval
             rtbAppRemarks.Enabled = False
             btnApprove.Enabled = False
         Catch ex As Exception
-
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
 
@@ -115,7 +115,7 @@ Public Class UcRPTradingLossApproval
                     ' The focused row handle is used as the table row index. This holds while the
                     ' view keeps table order, and AllowSort is off in the designer.
                     Dim drwL As DataRow = dtcL(grdVTrn.FocusedRowHandle)
-                    qEventTrxID.EditValue = drwL.Item("qBndTrnID")
+                    qEventTrxID.EditValue = drwL.Item("qEventTrxID")
                     TrdLossID.EditValue = drwL.Item("qTradeLostID")
                     txtTypeLosses.EditValue = drwL.Item("TypeLosses")
                     txtMethodDeduct.EditValue = drwL.Item("MethodDeduct")
@@ -125,10 +125,10 @@ Public Class UcRPTradingLossApproval
                     rtbAppRemarks.Text = ""
 
                 Case "CHK"
-                    Dim drwL As DataRow = dtcL(grdVTrn.FocusedRowHandle)
                     ' Leaving here keeps the result False, so the click handler leaves remarks and
                     ' approve disabled.
                     If dtcL.Rows.Count = 0 Then Exit Function
+                    Dim drwL As DataRow = dtcL(grdVTrn.FocusedRowHandle)
             End Select
 
             ListGrid = True
@@ -209,8 +209,9 @@ Public Class UcRPTradingLossApproval
                 sender.ShowPopup
 
             ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Up Then
-                Dim fwiz As New FormStockWizard
-                fwiz.ShowDialog()
+                Using fwiz As New FormStockWizard
+                    fwiz.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
