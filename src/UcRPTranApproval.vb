@@ -150,6 +150,7 @@ Public Class UcRPTranApproval
             ' whole batch. It runs before the class dispatch, so it applies to every asset class.
             ' For manual journals and fund expenses the loaders copy KeyInBy into DealerKeyInBy.
             For Each _Index As Integer In arrTrx
+                If _Index < 0 Then Continue For
                 Dim _strDealerKeyInBy As String = GridViewTran.GetRowCellValue(_Index, "DealerKeyInBy").ToString
                 If _strDealerKeyInBy = SecurityManager.CurrentUser.U_ID Then
 
@@ -1353,7 +1354,7 @@ Public Class UcRPTranApproval
 
                     ' The UTF status becomes "R" before the rejection record is written. The
                     ' qUTFTrnID column holds the same value LoadUTFTrn copied into DealID.
-                    FendarenServices.RadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID("R", GridViewTran.GetRowCellValue(_Index, "qUTFTrnID").ToString)
+                    If _Index > -1 Then FendarenServices.RadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID("R", GridViewTran.GetRowCellValue(_Index, "qUTFTrnID").ToString)
                     FendarenServices.SDFComplianceService.UpdateFoAAAApprovalTrn(v_tblApprovalTrn)
                 End If
 
