@@ -563,8 +563,9 @@ Public Class UcRPPortHoldingMatch
 
     Private Sub BtnMapFund_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMapFund.Click
         Try
-            Dim f As New FormCTMMapFundList
-            f.ShowDialog()
+            Using f As New FormCTMMapFundList
+                f.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -573,8 +574,9 @@ Public Class UcRPPortHoldingMatch
     End Sub
     Private Sub BtnMapStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMapStock.Click
         Try
-            Dim f As New FormCTMMapStockList
-            f.ShowDialog()
+            Using f As New FormCTMMapStockList
+                f.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw

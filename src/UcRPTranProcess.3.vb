@@ -256,8 +256,9 @@ Partial Public Class UcRPTranProcess
 
     Private Sub BtnMapFundCode_Click(sender As Object, e As EventArgs) Handles BtnMapFundCode.Click
         Try
-            Dim Frm As New FormCTMMapFundList
-            Frm.ShowDialog()
+            Using Frm As New FormCTMMapFundList
+                Frm.ShowDialog()
+            End Using
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
                 ' re-throws the current exception
@@ -268,8 +269,9 @@ Partial Public Class UcRPTranProcess
 
     Private Sub BtnMapCashStockCode_Click(sender As Object, e As EventArgs) Handles BtnMapCashStockCode.Click
         Try
-            Dim Frm As New FormEFMMapCashCPList
-            Frm.ShowDialog()
+            Using Frm As New FormEFMMapCashCPList
+                Frm.ShowDialog()
+            End Using
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
                 ' re-throws the current exception
