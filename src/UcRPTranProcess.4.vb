@@ -163,7 +163,7 @@ Partial Public Class UcRPTranProcess
 
                         Dim DTExt As DataTable = GridTranExt.DataSource
                         For Each drExt In DTExt.Rows
-                            If drExt("Select") = True Then
+                            If Not IsDBNull(drExt("Select")) AndAlso CBool(drExt("Select")) AndAlso String.Compare(drExt("FileExist"), "Yes", True) = 0 Then
                                 ' Setting Done to Total stops the check above from marking this
                                 ' type again on a later run. If Total is 0, Done stays 0 and the
                                 ' type is marked again.
@@ -217,6 +217,7 @@ Partial Public Class UcRPTranProcess
             End If
 
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             ' Messages containing this text are shown directly and are not passed to the policy.
             ' Other exceptions are rethrown only when the policy returns True.
             If ex.Message.Contains("is a invalid") Then
