@@ -116,9 +116,9 @@ Partial Public Class UcRPTranProcess
                         GLDT.Clear()
                         ' A currency mismatch between fund and settlement counts as cycle 1. Only
                         ' rows with an accounting date on or before the business date are counted.
-                        ' MMM follows the current culture's month names.
+                        ' MMM uses the invariant culture's month names.
                         GLDT = FendarenServiceRef.FendarenServices.UtilityService.GetLookUpData("qTempTrnID|qTrnCode", "FoAAATransactionTrn A Inner Join dbo.fn_GetFundListByCompany('" & g_CurrentCompanyID & "') C On A.qFundCode=C.qFundCode", Nothing, " A.UploadFlag IN ('F','X','FF') And Case When C.FundCurrency <> A.SettCurrency Then 1 Else 0 End <= " & iCycle & _
-                        " And C.UTFlag Like '" & sUTFlag & "' And FileCategory = 'XenosCashInOut' And A.AccDate <= '" & DtBizDate.DateTime.ToString("dd-MMM-yyyy") & "'")
+                        " And C.UTFlag Like '" & sUTFlag & "' And FileCategory = 'XenosCashInOut' And A.AccDate <= '" & DtBizDate.DateTime.ToString("dd-MMM-yyyy", System.Globalization.CultureInfo.InvariantCulture) & "'")
                         iMaxRow = iMaxRow + GLDT.Rows.Count
                     End If
                 Case "PRICE"
