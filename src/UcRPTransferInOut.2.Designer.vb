@@ -451,7 +451,7 @@ Partial Class UcRPTransferInOut
         Me.rgMMType.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgMMType.Properties.Appearance.Options.UseBackColor = True
         Me.rgMMType.Properties.Columns = 2
-        Me.rgMMType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Repo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Fixed Deposit")})
+        Me.rgMMType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Repo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Fixed Deposit")})
         Me.rgMMType.Size = New System.Drawing.Size(338, 39)
         ToolTipTitleItem27.Text = "Money Market Type"
         ToolTipItem27.LeftIndent = 6
@@ -1020,7 +1020,7 @@ Partial Class UcRPTransferInOut
         Me.rgTransferType.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgTransferType.Properties.Appearance.Options.UseBackColor = True
         Me.rgTransferType.Properties.Columns = 2
-        Me.rgTransferType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Transfer In"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Transfer Out")})
+        Me.rgTransferType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Transfer In"), New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Transfer Out")})
         Me.rgTransferType.Size = New System.Drawing.Size(366, 69)
         ToolTipTitleItem21.Text = "Cash Transaction Type"
         ToolTipItem21.LeftIndent = 6
