@@ -106,7 +106,7 @@ Partial Public Class UcRPTransferInOut
         dtePurchaseDateMM.SuperTip = GetSuperTips(MYLanguage.Stt_PlacementDate, MYLanguage.Stc_PlacementDateSelect)
         dteMaturityDateMM.SuperTip = GetSuperTips(MYLanguage.Stt_MaturityDate, MYLanguage.Stc_MaturityDateSelect)
         CalcTranYTM.SuperTip = GetSuperTips(MYLanguage.Stt_InterestRate, MYLanguage.Stc_InterestRate)
-        CalcAccruedInterest.SuperTip = GetSuperTips(MYLanguage.Stt_AccruedInterest, MYLanguage.Stc_AccruedInterest)
+        CalcAccruedInterestMM.SuperTip = GetSuperTips(MYLanguage.Stt_AccruedInterest, MYLanguage.Stc_AccruedInterest)
         cmbBankAccMM.SuperTip = GetSuperTips(MYLanguage.Stt_SourceBankAcc, MYLanguage.Stc_SourceBankAcc)
         'Islamic Changes
         If bIslamicGlobalFlag Then
@@ -115,7 +115,7 @@ Partial Public Class UcRPTransferInOut
             lblTranYTM.Text = MYLanguage.Lbl_ProfitRate
             CalcTranYTM.SuperTip = GetSuperTips(MYLanguage.Stt_ProfitRate, MYLanguage.Stc_ProfitRate)
             lblAccruedInterestMM.Text = MYLanguage.Lbl_AccruedProfit
-            CalcAccruedInterest.SuperTip = GetSuperTips(MYLanguage.Stt_AccruedProfit, MYLanguage.Stc_AccruedProfit)
+            CalcAccruedInterestMM.SuperTip = GetSuperTips(MYLanguage.Stt_AccruedProfit, MYLanguage.Stc_AccruedProfit)
             gcTranYTM.Caption = MYLanguage.col_ProfitRate
             gcAccruedInterest.Caption = MYLanguage.Col_AccruedProfit
         End If
