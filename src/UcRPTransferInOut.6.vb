@@ -322,13 +322,13 @@ Partial Public Class UcRPTransferInOut
     Private Function ETFTransRCheck() As Boolean
         Try
             ETFTransRCheck = False
-            Dim dTotalCost As Double = 0, dDiff As Double = 0
+            Dim dTotalCost As Decimal = 0, dDiff As Decimal = 0
 
             For i As Integer = 0 To dtTransferData.Rows.Count - 1
-                dTotalCost += dtTransferData(i).Item("Proceed")
+                dTotalCost += CDec(dtTransferData(i).Item("Proceed"))
             Next
 
-            dDiff = (dNAVPerUnit * dTotUnit) - (dTotalCost + dCashComponent)
+            dDiff = (CDec(dNAVPerUnit) * CDec(dTotUnit)) - (dTotalCost + CDec(dCashComponent))
 
             If dDiff = 0 Then
                 ETFTransRCheck = True
