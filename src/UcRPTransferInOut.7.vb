@@ -22,6 +22,7 @@ Partial Public Class UcRPTransferInOut
     ''' the grid is filled only if all rows pass.
     ''' </summary>
     Private Sub BtnBatchUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBatchUpload.Click
+        Dim bExcelOpen As Boolean = False
         Try
             Dim bIsValid As Boolean = True
 
@@ -39,6 +40,7 @@ Partial Public Class UcRPTransferInOut
 
                 'get handle of the most recent excel process--
                 xlApp = New Excel.Application
+                bExcelOpen = True
                 Dim hwnd As IntPtr = IntPtr.Zero
 
                 ' The window handle is taken now, while Excel is still running, so its process can
@@ -101,7 +103,7 @@ Partial Public Class UcRPTransferInOut
                     End If
 
                     If Not IsDate(xlApp.Range("G" & R).Value) Then
-                        MessageBox.Show("Invalid Date at Row " & R.ToString & " - " & xlApp.Range("G" & R).Value.ToString, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show("Invalid Date at Row " & R.ToString & " - " & xlApp.Range("G" & R).Value, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         bIsValid = False
                         Exit For
                     End If
@@ -160,6 +162,7 @@ Partial Public Class UcRPTransferInOut
                 '--release from the memory
                 xlApp.Workbooks.Close()
                 xlApp.Quit()
+                bExcelOpen = False
                 ' Collecting garbage and waiting for finalizers releases the COM wrappers still
                 ' holding Excel.
                 GC.Collect()
@@ -176,7 +179,8 @@ Partial Public Class UcRPTransferInOut
         Catch ex As Exception
             ' On failure, Excel is closed and its process ended in the same way before the
             ' exception is rethrown.
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            Dim bRethrow As Boolean = ExceptionPolicy.HandleException(ex, "PresentationPolicy")
+            If bExcelOpen Then
 
                 'clean up any existing additional Excel process IDs not closed properly 
                 Dim hwnd As IntPtr = IntPtr.Zero
@@ -190,7 +194,9 @@ Partial Public Class UcRPTransferInOut
                 Dim xlProcess As System.Diagnostics.Process
                 xlProcess = System.Diagnostics.Process.GetProcessById(processID)
                 xlProcess.Kill()
+            End If
 
+            If bRethrow Then
                 Throw
             End If
         End Try
