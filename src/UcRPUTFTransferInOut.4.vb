@@ -127,7 +127,7 @@ Partial Public Class UcRPUTFTransferInOut
 
                 For rows_no As Integer = 0 To dtTransferData.Rows.Count - 1
 
-                    Dim iUnit_dp As Integer = RadarUTFService.GetUnitRounding(cmbStockCode.Text)
+                    Dim iUnit_dp As Integer = RadarUTFService.GetUnitRounding(dtTransferData(rows_no)("qStockCode").ToString)
 
                     Dim sTrnCode As String = dtTransferData(rows_no)("qTrnCode").ToString()
 
