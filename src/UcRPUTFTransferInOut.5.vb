@@ -92,8 +92,8 @@ Partial Public Class UcRPUTFTransferInOut
                     End If
 
                     'Validate Trn Code
-                    If FendarenServices.UtilityService.GetDesc("qTrnCode", "aaAAATransactionSdf", "qTrnCode", (xlApp("B" & i).Value).ToString, " AND qProductType='UTF'") = "0" Then
-                        MessageBox.Show("Invalid Transaction Code at Row " & i.ToString & " - " & xlApp("B" & i).Value.ToString, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If FendarenServices.UtilityService.GetDesc("qTrnCode", "aaAAATransactionSdf", "qTrnCode", Convert.ToString(xlApp("B" & i).Value), " AND qProductType='UTF'") = "0" Then
+                        MessageBox.Show("Invalid Transaction Code at Row " & i.ToString & " - " & Convert.ToString(xlApp("B" & i).Value), "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         isValid = False
                         Exit For
                     End If
@@ -128,7 +128,7 @@ Partial Public Class UcRPUTFTransferInOut
 
                     'Validate Trade Date
                     If Not IsDate(xlApp("F" & i).Value) Then
-                        MessageBox.Show("Invalid Date at Row " & i.ToString & " - " & xlApp("F" & i).Value.ToString, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show("Invalid Date at Row " & i.ToString & " - " & Convert.ToString(xlApp("F" & i).Value), "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         isValid = False
                         Exit For
                     End If
@@ -178,19 +178,23 @@ Partial Public Class UcRPUTFTransferInOut
 
 
         Catch ex As Exception
-            ' Excel is closed and its process killed only when the policy asks for a rethrow.
+            ' Excel is closed and its process killed whatever the policy decides.
+            If xlApp IsNot Nothing Then
+                Try
+                    Dim scrptPtr As New IntPtr
+                    scrptPtr = IntPtr.Zero
+                    scrptPtr = New IntPtr(xlApp.Parent.Hwnd)
+                    xlApp.Workbooks.Close()
+                    xlApp.Quit()
+
+                    GC.Collect()
+                    GC.WaitForPendingFinalizers()
+                    GetWindowThreadProcessId(scrptPtr, pid)
+                    Process.GetProcessById(pid).Kill()
+                Catch
+                End Try
+            End If
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
-
-                Dim scrptPtr As New IntPtr
-                scrptPtr = IntPtr.Zero
-                scrptPtr = New IntPtr(xlApp.Parent.Hwnd)
-                xlApp.Workbooks.Close()
-                xlApp.Quit()
-
-                GC.Collect()
-                GC.WaitForPendingFinalizers()
-                GetWindowThreadProcessId(scrptPtr, pid)
-                Process.GetProcessById(pid).Kill()
 
                 Throw
             End If
