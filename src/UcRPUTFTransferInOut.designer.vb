@@ -469,7 +469,7 @@ Partial Class UcRPUTFTransferInOut
         Me.rgTransferType.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgTransferType.Properties.Appearance.Options.UseBackColor = True
         Me.rgTransferType.Properties.Columns = 2
-        Me.rgTransferType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Transfer In"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Transfer Out")})
+        Me.rgTransferType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Transfer In"), New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Transfer Out")})
         Me.rgTransferType.Size = New System.Drawing.Size(285, 58)
         ToolTipTitleItem4.Text = "Cash Transaction Type"
         ToolTipItem4.LeftIndent = 6
