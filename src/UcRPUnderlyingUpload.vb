@@ -90,6 +90,8 @@ Public Class UcRPUnderlyingUpload
         Try
 
             ListInfo.Items.Clear()
+            GridImported.DataSource = Nothing
+            DTResult.Rows.Clear()
 
             ' The service returns a fresh table each time, so the FileExist column is added again
             ' after every fetch.
@@ -159,13 +161,18 @@ Public Class UcRPUnderlyingUpload
 
                         row = DTResult.NewRow
 
-                        ' In this layout, unmatched codes appear only as N/A in the grid. No line
-                        ' is added to ListInfo, so the upload check does not catch them.
+                        ' In this layout, unmatched codes appear as N/A in the grid, and the line
+                        ' added to ListInfo blocks the upload.
                         row("qFundCode") = ValidateFundCode(xlWb.ActiveSheet.Range("A" & i).Text)
+
+                        If row("qFundCode") = "N/A" Then
+                            ListInfo.Items.Add(DTExtMng(x).qManagerCode & " - " & "Fund Code: " & xlWb.ActiveSheet.Range("A" & i).Text & " does not exist.")
+                        End If
+
                         row("qProductType") = xlWb.ActiveSheet.Range("C" & i).Text
                         row("qStockCode") = xlWb.ActiveSheet.Range("D" & i).Text
                         ' A blank or unparseable cell makes CDate or CDbl throw. That ends the
-                        ' whole import in the Catch, leaving whatever rows were already added.
+                        ' whole import in the Catch, which discards the rows already added.
                         row("PurchaseDate") = CDate(xlWb.ActiveSheet.Range("E" & i).Text)
                         row("MaturityDate") = CDate(xlWb.ActiveSheet.Range("F" & i).Text)
                         row("UnitFaceValue") = CDbl(xlWb.ActiveSheet.Range("G" & i).Value)
@@ -205,6 +212,12 @@ Public Class UcRPUnderlyingUpload
             End If
 
         Catch ex As Exception
+            DTResult.Rows.Clear()
+            If xlApp IsNot Nothing Then
+                xlApp.Workbooks.Close()
+                xlApp.Quit()
+                CloseExcelApp()
+            End If
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
@@ -275,9 +288,12 @@ Public Class UcRPUnderlyingUpload
             End If
         Catch ex As Exception
             ' This cleans up the Excel instance that was open when the failure happened.
-            xlApp.Workbooks.Close()
-            xlApp.Quit()
-            CloseExcelApp()
+            DTResult.Rows.Clear()
+            If xlApp IsNot Nothing Then
+                xlApp.Workbooks.Close()
+                xlApp.Quit()
+                CloseExcelApp()
+            End If
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
@@ -378,6 +394,7 @@ Public Class UcRPUnderlyingUpload
         ' FinalReleaseComObject drops any remaining references so the application object is fully
         ' released.
         System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
+        xlApp = Nothing
     End Sub
 
     Private Sub BtnUpload_Click(sender As System.Object, e As System.EventArgs) Handles BtnUpload.Click
@@ -388,8 +405,8 @@ Public Class UcRPUnderlyingUpload
                 Exit Sub
             End If
 
-            ' Any line in ListInfo counts as a failed check and blocks the upload. Only ImportFile
-            ' adds such lines, one for each unmatched fund or stock code.
+            ' Any line in ListInfo counts as a failed check and blocks the upload. The import
+            ' routines add such lines, one for each unmatched fund or stock code.
             If ListInfo.Items.Count > 0 Then
                 MessageBox.Show(MYLanguage.Str_UnderlyingUploadCheckFailed, MYLanguage.Str_CheckFailed, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
