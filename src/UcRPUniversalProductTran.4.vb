@@ -148,7 +148,7 @@ Partial Public Class UcRPUniversalProductTran
             Cursor = Cursors.WaitCursor
             oFrmGENHolding.ShowDialog()
 
-            DTUPT.Rows.Clear()
+            If DTUPT IsNot Nothing Then DTUPT.Rows.Clear()
             DTUPT = New DataTable
             DTUPT = oFrmGENHolding.ReturnSelectedMethod(sParcelID, dMatureDate, sMasterID, iModeID, sStockCode)
             ' No selection in the holdings dialog leaves the screen unchanged.
