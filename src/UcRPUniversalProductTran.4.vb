@@ -149,13 +149,14 @@ Partial Public Class UcRPUniversalProductTran
             oFrmGENHolding.ShowDialog()
 
             If DTUPT IsNot Nothing Then DTUPT.Rows.Clear()
-            DTUPT = New DataTable
-            DTUPT = oFrmGENHolding.ReturnSelectedMethod(sParcelID, dMatureDate, sMasterID, iModeID, sStockCode)
-            ' No selection in the holdings dialog leaves the screen unchanged.
-            If DTUPT Is Nothing Then
+            Dim dtPicked As DataTable = oFrmGENHolding.ReturnSelectedMethod(sParcelID, dMatureDate, sMasterID, iModeID, sStockCode)
+            oFrmGENHolding.Dispose()
+            ' No selection in the holdings dialog leaves the table empty.
+            If dtPicked Is Nothing Then
                 Cursor = Cursors.Default
                 Exit Sub
             End If
+            DTUPT = dtPicked
 
 
             Cursor = Cursors.Default
@@ -298,6 +299,7 @@ EndofSub:
                 Dim frm As New FormLimitDetails
                 frm.Set_Parameters(sender.GetFocusedRowCellValue("qFundCode").ToString, txtNewStockCode.Text, sTrnMode, "A", 0, 1, 0.0)
                 frm.ShowDialog()
+                frm.Dispose()
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

@@ -36,6 +36,7 @@ Partial Public Class UcRPUniversalProductTran
 
             fList.ShowDialog()
             dr = fList.GetGENTrn()
+            fList.Dispose()
 
             If dr IsNot Nothing Then
                 ' The grid is detached while the table is cleared and refilled, then bound again
@@ -78,7 +79,7 @@ Partial Public Class UcRPUniversalProductTran
                 If dr("ParcelAveFlag") = "Parcel" Then
                     cmbParcelAve.SelectedIndex = 0
                 Else
-                    cmbParcelAve.SelectedIndex = 0
+                    cmbParcelAve.SelectedIndex = 1
                 End If
 
                 Call cmbInvType.SetMyValue(dr("qInvType"))
@@ -118,6 +119,7 @@ Partial Public Class UcRPUniversalProductTran
 
             fList.SetRevFlag(True)
             fList.ShowDialog()
+            fList.Dispose()
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
