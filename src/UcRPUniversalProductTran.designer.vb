@@ -233,7 +233,7 @@ Partial Class UcRPUniversalProductTran
         Me.gccUnits.FieldName = "UnitFaceValue"
         Me.gccUnits.MinWidth = 40
         Me.gccUnits.Name = "gccUnits"
-        Me.gccUnits.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Units", "{0:n}")})
+        Me.gccUnits.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "UnitFaceValue", "{0:n}")})
         Me.gccUnits.Visible = True
         Me.gccUnits.VisibleIndex = 1
         Me.gccUnits.Width = 150
@@ -551,7 +551,7 @@ Partial Class UcRPUniversalProductTran
         Me.gccAmount.FieldName = "NetProceed"
         Me.gccAmount.MinWidth = 40
         Me.gccAmount.Name = "gccAmount"
-        Me.gccAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "PrincipalAmt", "{0:n}")})
+        Me.gccAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "NetProceed", "{0:n}")})
         Me.gccAmount.Visible = True
         Me.gccAmount.VisibleIndex = 4
         Me.gccAmount.Width = 150
