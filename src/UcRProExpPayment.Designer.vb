@@ -168,8 +168,6 @@ Partial Class UcRProExpPayment
         'gvColAccDate
         '
         Me.gvColAccDate.Caption = "gvColAccDate"
-        Me.gvColAccDate.DisplayFormat.FormatString = "{0:n}"
-        Me.gvColAccDate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.gvColAccDate.FieldName = "AccDate"
         Me.gvColAccDate.Name = "gvColAccDate"
         Me.gvColAccDate.Visible = True
@@ -178,6 +176,8 @@ Partial Class UcRProExpPayment
         'gvColAmount
         '
         Me.gvColAmount.Caption = "gvColAmount"
+        Me.gvColAmount.DisplayFormat.FormatString = "{0:n}"
+        Me.gvColAmount.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.gvColAmount.FieldName = "Amount"
         Me.gvColAmount.Name = "gvColAmount"
         Me.gvColAmount.Visible = True
