@@ -4,6 +4,9 @@ Imports FendarenServiceRef
 
 Public Class UcRProRentParcel
 
+    ' True while one rent handler is writing the other rent field.
+    Private m_bSyncingRent As Boolean
+
 
     ''' <summary>
     ''' Resets every entry. It is called at construction and after a successful save.
@@ -193,18 +196,23 @@ Public Class UcRProRentParcel
     End Sub
 
     ''' <summary>
-    ''' Setting TxtGrossRent here fires TxtGrossRent_EditValueChanged, which writes TxtRentPerSF
-    ''' back, so the two handlers run in turn. For example, an area of 1200 and a rent of 3.5 per
+    ''' Setting TxtGrossRent here fires TxtGrossRent_EditValueChanged, which does not write
+    ''' TxtRentPerSF back while this update runs. For example, an area of 1200 and a rent of 3.5 per
     ''' square foot give a gross rent of 4200.
     ''' </summary>
     Private Sub TxtRentPerSF_EditValueChanged(sender As Object, e As EventArgs) Handles TxtRentPerSF.EditValueChanged
         Try
             ' A blank rate is skipped, so Initial can clear the field without doing any
             ' arithmetic.
-            If TxtRentPerSF.Text <> "" Then
+            If TxtRentPerSF.Text <> "" AndAlso Not m_bSyncingRent Then
                 ' The text is converted to Double by late binding. A blank lettable area throws
                 ' InvalidCastException, which is passed to the exception policy.
-                TxtGrossRent.Text = Math.Round(TxtLettableArea.Text * TxtRentPerSF.Text, 6, MidpointRounding.AwayFromZero)
+                m_bSyncingRent = True
+                Try
+                    TxtGrossRent.Text = Math.Round(TxtLettableArea.Text * TxtRentPerSF.Text, 6, MidpointRounding.AwayFromZero)
+                Finally
+                    m_bSyncingRent = False
+                End Try
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -221,8 +229,13 @@ Public Class UcRProRentParcel
     Private Sub TxtGrossRent_EditValueChanged(sender As Object, e As EventArgs) Handles TxtGrossRent.EditValueChanged
         Try
             ' A blank gross rent is skipped, so Initial can clear the field without dividing.
-            If TxtGrossRent.Text <> "" Then
-                TxtRentPerSF.Text = Math.Round(TxtGrossRent.Text / TxtLettableArea.Text, 6, MidpointRounding.AwayFromZero)
+            If TxtGrossRent.Text <> "" AndAlso Not m_bSyncingRent Then
+                m_bSyncingRent = True
+                Try
+                    TxtRentPerSF.Text = Math.Round(TxtGrossRent.Text / TxtLettableArea.Text, 6, MidpointRounding.AwayFromZero)
+                Finally
+                    m_bSyncingRent = False
+                End Try
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
