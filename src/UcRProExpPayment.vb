@@ -104,6 +104,7 @@ Public Class UcRProExpPayment
             If SFD.FileName <> "" Then
                 GridExpPayment.ExportToXls(SFD.FileName)
             End If
+            SFD.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -155,6 +156,7 @@ Public Class UcRProExpPayment
                 ' value is the property code text.
                 oFrm.set_Code(sCode, CmbStockCode.Text)
                 oFrm.ShowDialog()
+                oFrm.Dispose()
                 ' Reloads after the dialog closes, whatever its result.
                 LoadGrid()
             End If
@@ -179,6 +181,7 @@ Public Class UcRProExpPayment
                 Dim oFrm As New FormRProExpPayment
                 oFrm.set_Code("", CmbStockCode.Text)
                 oFrm.ShowDialog()
+                oFrm.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception

@@ -100,6 +100,7 @@ Public Class UcRProValuation
             If dlgSave.FileName <> "" Then
                 GridValuation.ExportToXls(dlgSave.FileName)
             End If
+            dlgSave.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -115,6 +116,7 @@ Public Class UcRProValuation
                 Dim Obj As New FormRProValuation
                 Obj.Code = CmbStockCode.Text
                 Obj.ShowDialog()
+                Obj.Dispose()
 
                 ' The grid reloads however the dialog was closed.
                 LoadGrid()
@@ -153,6 +155,7 @@ Public Class UcRProValuation
                 Obj.Code = CmbStockCode.Text
                 Obj.ValueDate(dtValueDate) = True
                 Obj.ShowDialog()
+                Obj.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
@@ -193,6 +196,7 @@ Public Class UcRProValuation
                 Obj.Code = CmbStockCode.Text
                 Obj.ValueDate(dtValueDate) = True
                 Obj.ShowDialog()
+                Obj.Dispose()
                 LoadGrid()
             End If
         Catch ex As Exception
