@@ -37,7 +37,7 @@ Public Class UcRRDxMain
     Private Sub TreeListDxReport_DoubleClick(sender As Object, ByVal e As EventArgs) Handles TreeListDxReport.DoubleClick
         Try
             Dim AW As String = TreeListDxReport.GetFocusedRowCellDisplayText(ColAW)
-            If AW <> "0" Then
+            If Not String.IsNullOrEmpty(AW) AndAlso AW <> "0" Then
                 Dim sRptID As String = TreeListDxReport.GetFocusedRowCellDisplayText(ColTitle)
 
                 Dim sUrl = FendarenServices.UtilityService.GetCompanySetting("WebUrlAuthenticationServer")
