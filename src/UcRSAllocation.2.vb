@@ -25,7 +25,7 @@ Partial Public Class UcRSAllocation
 
                 Dim dQuantity As Double = GvColQuantity.SummaryText
                 Dim bMarriedDeal As Boolean = ChkMarriedDeal.Checked
-                Dim dSpecRate As Double = TxtSpecRate.Text
+                Dim dSpecRate As Double = Val(TxtSpecRate.Text)
 
                 ValidateTranPriceSingleRow(e.RowHandle, False, "")
 
@@ -41,11 +41,11 @@ Partial Public Class UcRSAllocation
                 If DT(e.RowHandle).Item("ERate").ToString = "" Then
                     DT(e.RowHandle).Item("ERate") = 0
                 End If
-                ' A rate of 1 or more multiplies and a smaller rate divides, so either quote
+                ' A rate of 1 or more (or zero) multiplies and a smaller non-zero rate divides, so either quote
                 ' direction gives the same result. For example, with NetProceed 1000, a rate of 4
                 ' gives 1000 * 4 = 4000, and a rate of 0.25 gives 1000 / 0.25 = 4000.
                 If bPoolFundAllocation Then
-                    If DT(e.RowHandle).Item("ERate") >= 1 Then
+                    If DT(e.RowHandle).Item("ERate") >= 1 OrElse DT(e.RowHandle).Item("ERate") = 0 Then
                         DT(e.RowHandle).Item("WSSettledValue") = UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") * DT(e.RowHandle).Item("ERate"), UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))
                     Else
                         DT(e.RowHandle).Item("WSSettledValue") = UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") / DT(e.RowHandle).Item("ERate"), UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))
@@ -56,7 +56,7 @@ Partial Public Class UcRSAllocation
                     If CInt(UtilityService.GetCompanySetting("SettlementMode")) = 0 Then
                         DT(e.RowHandle).Item("WSSettledValue") = 0
                     Else
-                        If DT(e.RowHandle).Item("ERate") >= 1 Then
+                        If DT(e.RowHandle).Item("ERate") >= 1 OrElse DT(e.RowHandle).Item("ERate") = 0 Then
                             DT(e.RowHandle).Item("WSSettledValue") = UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") * DT(e.RowHandle).Item("ERate"), UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))
                         Else
                             DT(e.RowHandle).Item("WSSettledValue") = UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") / DT(e.RowHandle).Item("ERate"), UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))

@@ -109,9 +109,9 @@ Partial Public Class UcRSAllocation
                 End If
 
                 If bPoolFundAllocation = True Then
-                    ' A rate of 1 or more is multiplied and a rate below 1 is divided. So 4 and
-                    ' 0.25 both turn 100 into 400 in the fund currency.
-                    If DT.Rows(i_Row)("ERate") >= 1 Then
+                    ' A rate of 1 or more (or zero) is multiplied and a smaller rate is divided.
+                    ' So 4 and 0.25 both turn 100 into 400 in the fund currency.
+                    If DT.Rows(i_Row)("ERate") >= 1 OrElse DT.Rows(i_Row)("ERate") = 0 Then
                         DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") * DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
                     Else
                         DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") / DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
@@ -119,7 +119,7 @@ Partial Public Class UcRSAllocation
                 ElseIf CInt(FendarenServices.UtilityService.GetCompanySetting("SettlementMode")) = 0 Then
                     DT.Rows(i_Row)("WSSettledValue") = 0
                 Else
-                    If DT.Rows(i_Row)("ERate") >= 1 Then
+                    If DT.Rows(i_Row)("ERate") >= 1 OrElse DT.Rows(i_Row)("ERate") = 0 Then
                         DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") * DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
                     Else
                         DT.Rows(i_Row)("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT.Rows(i_Row)("NetProceed") / DT.Rows(i_Row)("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT.Rows(i_Row)("qFundCode")))
