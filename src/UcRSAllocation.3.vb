@@ -10,7 +10,7 @@ Partial Public Class UcRSAllocation
     ''' <remarks></remarks>
     Private Sub BtnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
         Dim dstStock As DataTable
-        Dim oXL As Microsoft.Office.Interop.Excel.Application
+        Dim oXL As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             dstStock = FendarenServices.RadarStockService.GetStockDetails(Me.CmbStock.Text, m_sBuySell)
             Dim fileName As String
@@ -81,6 +81,12 @@ Partial Public Class UcRSAllocation
             oXL.Visible = True
             oXL.WindowState = Microsoft.Office.Interop.Excel.XlWindowState.xlMaximized
         Catch ex As Exception
+            If oXL IsNot Nothing Then
+                oXL.DisplayAlerts = False
+                oXL.Quit()
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(oXL)
+                oXL = Nothing
+            End If
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
