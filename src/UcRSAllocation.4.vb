@@ -195,6 +195,7 @@ Partial Public Class UcRSAllocation
                 SplashScreenManager.CloseForm(False)
             End If
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
