@@ -114,12 +114,12 @@ Partial Public Class UcRSAllocation
             'Get Stock Price for Chart
             Dim o_DT As DataTable = RadarStockService.GetStockDetails(CmbStock.Text, m_sBuySell)
             dPriceClose = CDbl(o_DT(0)("PriceClose")) 'For Chart purpose, fetch more previous dates data
-            ' This reads the trade date still on screen; the order's own trade date is only set
-            ' further down, so reordering these steps shifts the chart range.
-            Dim dtBackTradeDate As DateTime = DtTradeDate.DateTime.AddDays(-10)
+            ' The chart range is taken from the loaded order's own trade date, not the one on screen.
+            Dim dtOrderTradeDate As DateTime = CDate(DT(0)("TradeDate").ToString())
+            Dim dtBackTradeDate As DateTime = dtOrderTradeDate.AddDays(-10)
 
             Dim dtChartPrice As New RS_SDFRateRef.dsSDFRateRef.aaAAAPriceSdfDataTable
-            dtChartPrice = SDFRateRefService.GetPriceChartDataByStockDateRange(CmbStock.Text, 1, dtBackTradeDate, DtTradeDate.DateTime)
+            dtChartPrice = SDFRateRefService.GetPriceChartDataByStockDateRange(CmbStock.Text, 1, dtBackTradeDate, dtOrderTradeDate)
             ChartPrice.DataSource = dtChartPrice
 
             LblSecurityName.Text = o_DT(0)("StockName").ToString()

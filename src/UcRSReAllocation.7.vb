@@ -133,10 +133,10 @@ Partial Public Class UcRSReAllocation
                 Me.TxtTotalOrder.Text = FormatNumber(dbTotalQty.ToString, 2, False, , True)
                 FendarenServices.RadarStockService.GetStockDetails(CmbStock.Text, m_sBuySell)
 
-                ' PiChart
-                Dim StartDate As Date = DtTradeDate.DateTime.AddDays(-10)
+                ' PiChart, over the loaded order's own trade date, not the one on screen
+                Dim StartDate As Date = CDate(DT(0)("TradeDate")).AddDays(-10)
                 Dim PriceSdfDT As New RS_SDFRateRef.dsSDFRateRef.aaAAAPriceSdfDataTable
-                PriceSdfDT = FendarenServices.SDFRateRefService.GetPriceChartDataByStockDateRange(CmbStock.Text, 1, StartDate, DtTradeDate.DateTime)
+                PriceSdfDT = FendarenServices.SDFRateRefService.GetPriceChartDataByStockDateRange(CmbStock.Text, 1, StartDate, CDate(DT(0)("TradeDate")))
                 ChartPrice.DataSource = PriceSdfDT
 
                 'Build from top -> down
