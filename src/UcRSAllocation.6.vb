@@ -200,6 +200,10 @@ Partial Public Class UcRSAllocation
                 If MyEquityOrderTrn.Rows.Count > 0 Then
                     bResult = FendarenServices.RadarStockService.UpdateFoEqtPositionTrn(MyEquityOrderTrn)
                     MyEquityOrderTrn.Rows.Clear()
+                    If Not bResult Then
+                        MessageBox.Show(MYLanguage.Str_SavingFailed, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
+                    End If
                 End If
 
                 ' The threshold alert is sent only after all saves in this method have returned.
