@@ -75,9 +75,9 @@ Partial Public Class UcRSAllocation
 
             ' Total Trade Value (ADD) = Sum of NETPROCEED from Grid Alloation Tab (Strategy1)
             For N As Integer = 0 To DT.Rows.Count - 1
-                ' Each row takes away NetProceed divided by its ERate, so a row with NetProceed
+                ' Each row with a non-zero ERate takes away NetProceed divided by its ERate, so a row with NetProceed
                 ' -4000 and ERate 4 adds 1000 to the total.
-                dblTotal -= CDbl(DT(N)("NetProceed")) / IIf(CDbl(DT(N)("ERate")) = 0, 0, CDbl(DT(N)("ERate")))
+                If CDbl(DT(N)("ERate")) <> 0 Then dblTotal -= CDbl(DT(N)("NetProceed")) / CDbl(DT(N)("ERate"))
             Next
 
             Return dblTotal

@@ -79,9 +79,9 @@ Partial Public Class UcRSOrderAmendment
             Dim dTotalTradeValue As Double = 0
 
             For i As Integer = 0 To DT.Rows.Count - 1
-                ' Each line's value is quantity * price / ERate. For example, 1000 * 2.50 / 4.0
-                ' gives 625.
-                dTotalTradeValue += (CDbl(DT(i).Item("Quantity")) * CDbl(TxtPrice.Text)) / IIf(CDbl(DT(i).Item("ERate")) = 0, 0, CDbl(DT(i).Item("ERate")))
+                ' Each line with a non-zero ERate adds quantity * price / ERate. For example,
+                ' 1000 * 2.50 / 4.0 gives 625.
+                If CDbl(DT(i).Item("ERate")) <> 0 Then dTotalTradeValue += (CDbl(DT(i).Item("Quantity")) * CDbl(TxtPrice.Text)) / CDbl(DT(i).Item("ERate"))
             Next
 
             Return dTotalTradeValue
