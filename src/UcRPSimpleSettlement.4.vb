@@ -80,8 +80,8 @@ Partial Public Class UcRPSimpleSettlement
     Private Sub GridView1_CustomRowFilter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles GridView1.CustomRowFilter
         Dim handled As Boolean
         If cmbFundGrp.Text <> "" Then
-            If Not GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qFundGrpCode") Is Nothing Then
-                If (GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qFundGrpCode").ToString() <> cmbFundGrp.Text) Then
+            If Not GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qFundGrpCode") Is Nothing Then
+                If (GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qFundGrpCode").ToString() <> cmbFundGrp.Text) Then
                     e.Visible = False
                     handled = True
                 End If
@@ -89,8 +89,8 @@ Partial Public Class UcRPSimpleSettlement
         End If
 
         If cmbBroker.Text <> "" Then
-            If Not GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qCPCode") Is Nothing Then
-                If (GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qCPCode").ToString() <> cmbBroker.Text) Then
+            If Not GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qCPCode") Is Nothing Then
+                If (GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qCPCode").ToString() <> cmbBroker.Text) Then
                     e.Visible = False
                     handled = True
                 End If
@@ -98,8 +98,8 @@ Partial Public Class UcRPSimpleSettlement
         End If
 
         If cmbStockCode.Text <> "" Then
-            If Not GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qStockCode") Is Nothing Then
-                If (GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qStockCode").ToString() <> cmbStockCode.Text) Then
+            If Not GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qStockCode") Is Nothing Then
+                If (GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qStockCode").ToString() <> cmbStockCode.Text) Then
                     e.Visible = False
                     handled = True
                 End If
@@ -107,10 +107,10 @@ Partial Public Class UcRPSimpleSettlement
         End If
 
         If cboUnitTrust.Text <> "" Then
-            If Not GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "UTFlag") Is Nothing Then
+            If Not GridView1.GetListSourceRowCellValue(e.ListSourceRow, "UTFlag") Is Nothing Then
                 ' Compares UTFlag to the combo's SelectedIndex, so the item order must match the
                 ' flag values: index 0 for flag 0, index 1 for flag 1.
-                If (CInt(GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "UTFlag")) <> cboUnitTrust.SelectedIndex) Then
+                If (CInt(GridView1.GetListSourceRowCellValue(e.ListSourceRow, "UTFlag")) <> cboUnitTrust.SelectedIndex) Then
                     e.Visible = False
                     handled = True
                 End If
@@ -121,7 +121,7 @@ Partial Public Class UcRPSimpleSettlement
         If cboTran.Text <> "" Then
             Dim Tran As String
             ' Assumes every row has qTrnCode set whenever a transaction filter is chosen.
-            Tran = GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qTrnCode").ToString()
+            Tran = GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qTrnCode").ToString()
 
             ' Index 1 keeps only the listed codes for the product and index 2 hides them. Index 0
             ' and product types not listed here are never filtered by transaction.

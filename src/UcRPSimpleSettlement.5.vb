@@ -432,6 +432,7 @@ Partial Public Class UcRPSimpleSettlement
             ' A payment date earlier than the trade date is rejected before anything is saved.
             If CDate(sender.editvalue) < CDate(drFocused("TradeDate")) Then
                 MsgBox(MYLanguage.Str_DateAfterTradeDate, vbCritical + vbOKOnly, MYLanguage.Str_InvalidDate)
+                GridView1.SetFocusedRowCellValue(gccPayDate, drFocused("PayDate"))
                 Exit Sub
             End If
 

@@ -196,8 +196,10 @@ Public Class UcRSBLSettlement
             GridViewReversal.BestFitColumns()
 
         Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
 
-
+                Throw
+            End If
         End Try
 
     End Sub
@@ -318,9 +320,9 @@ Public Class UcRSBLSettlement
         Dim bContinue As Boolean
         'Custom Filter Action
         If cmbBroker.Text <> "" Then
-            If GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qCPCode") IsNot Nothing Then
+            If GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qCPCode") IsNot Nothing Then
 
-                If GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qCPCode").ToString <> cmbBroker.Text Then
+                If GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qCPCode").ToString <> cmbBroker.Text Then
                     e.Visible = False
                     bContinue = True
                 End If
@@ -328,9 +330,9 @@ Public Class UcRSBLSettlement
         End If
 
         If cmbStockCode.Text <> "" Then
-            If GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qStockCode") IsNot Nothing Then
+            If GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qStockCode") IsNot Nothing Then
 
-                If GridView1.GetRowCellValue(GridView1.GetRowHandle(e.ListSourceRow), "qStockCode").ToString <> cmbStockCode.Text Then
+                If GridView1.GetListSourceRowCellValue(e.ListSourceRow, "qStockCode").ToString <> cmbStockCode.Text Then
                     e.Visible = False
                     bContinue = True
                 End If
@@ -643,6 +645,7 @@ Public Class UcRSBLSettlement
             ' A settlement date earlier than the trade date is refused.
             If CDate(sender.editvalue) < CDate(dr("TradeDate")) Then
                 MsgBox(MYLanguage.Str_DateAfterTradeDate, MsgBoxStyle.Critical, MYLanguage.Str_InvalidDate)
+                GridView1.SetFocusedRowCellValue(gccPayDate, dr("PayDate"))
                 Exit Sub
             End If
             If MsgBox(MYLanguage.Str_ChangeSettDateContent & CDate(sender.editvalue), MsgBoxStyle.YesNo, MYLanguage.Str_ChangeSettDate) = MsgBoxResult.Yes Then
