@@ -136,9 +136,10 @@ Public Class UcRSBLTransactionList
 
     Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
         Try
-            Dim oSBLTrn As New FormSBLTransaction
-            ' The grid reloads after the dialog closes, whatever the dialog result.
-            oSBLTrn.ShowDialog()
+            Using oSBLTrn As New FormSBLTransaction
+                ' The grid reloads after the dialog closes, whatever the dialog result.
+                oSBLTrn.ShowDialog()
+            End Using
             LoadGridData()
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then Throw
@@ -195,7 +196,7 @@ Public Class UcRSBLTransactionList
                     LoadGridData()
 
                 ElseIf e.Button.Index = 2 Then
-                    Dim oSBLTrn As New FormSBLTransaction
+                    Using oSBLTrn As New FormSBLTransaction
                     If GridView.GetRowCellValue(vFocusedRowHandle, "SettFlag") Then
                         MessageBox.Show(MYLanguage.Str_CannotEditSettledTransaction, MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Stop)
                     Else
@@ -203,6 +204,7 @@ Public Class UcRSBLTransactionList
                         oSBLTrn.ShowDialog()
                         LoadGridData()
                     End If
+                    End Using
                 End If
 
                 vScope.Complete()
