@@ -95,8 +95,9 @@ Public Class UcRSBrokerView
 
                         If DVTemp.Rows.Count > 0 Then
                             ' The key matches anywhere in code or name; an empty key lists
-                            ' everything. When nothing matches, CopyToDataTable throws.
-                            SetCMB(v_ObjCmb, DVTemp.Select("qFundCode like '%" & IIf(v_sKey = Nothing, "", v_sKey) & "%' OR FundName like '%" & IIf(v_sKey = Nothing, "", v_sKey) & "%'").CopyToDataTable, "qFundCode|FundName", "Fund Code | Fund Name", "100|250")
+                            ' everything. When nothing matches, the list is left empty.
+                            Dim DRMatch As DataRow() = DVTemp.Select("qFundCode like '%" & Replace(v_sKey & "", "'", "''") & "%' OR FundName like '%" & Replace(v_sKey & "", "'", "''") & "%'")
+                            SetCMB(v_ObjCmb, If(DRMatch.Length > 0, DRMatch.CopyToDataTable, DVTemp.Clone), "qFundCode|FundName", "Fund Code | Fund Name", "100|250")
                         End If
                     End If
 
@@ -109,7 +110,8 @@ Public Class UcRSBrokerView
 
                         If DVTemp.Rows.Count > 0 Then
                             ' A Nothing key concatenates as an empty string, so every row matches.
-                            SetCMB(v_ObjCmb, DVTemp.Select("qCPCode like '%" & v_sKey & "%' OR CPName like '%" & v_sKey & "%'").CopyToDataTable, "qCPCode|CPName", "CP Code | CP Name", "100|250")
+                            Dim DRMatch As DataRow() = DVTemp.Select("qCPCode like '%" & Replace(v_sKey & "", "'", "''") & "%' OR CPName like '%" & Replace(v_sKey & "", "'", "''") & "%'")
+                            SetCMB(v_ObjCmb, If(DRMatch.Length > 0, DRMatch.CopyToDataTable, DVTemp.Clone), "qCPCode|CPName", "CP Code | CP Name", "100|250")
                         End If
                     End If
 
@@ -122,7 +124,8 @@ Public Class UcRSBrokerView
                         DVTemp = DTBroker.DefaultView.ToTable(True, "qCompanyID")
 
                         If DVTemp.Rows.Count > 0 Then
-                            SetCMB(v_ObjCmb, DVTemp.Select("qCompanyID like '%" & v_sKey & "%'").CopyToDataTable, "qCompanyID", "Entity", "100")
+                            Dim DRMatch As DataRow() = DVTemp.Select("qCompanyID like '%" & Replace(v_sKey & "", "'", "''") & "%'")
+                            SetCMB(v_ObjCmb, If(DRMatch.Length > 0, DRMatch.CopyToDataTable, DVTemp.Clone), "qCompanyID", "Entity", "100")
                         End If
                     End If
 
@@ -259,9 +262,8 @@ Public Class UcRSBrokerView
             ' spaces after commas stay part of the values.
             DTBroker.DefaultView.RowFilter = "qAssetAccType Not In ('" & stBreakField.Replace(",", "','") & "')"
 
-            ' The grid gets a copy of the filtered rows, so later RowFilter changes do not reach
-            ' it until it is bound again.
-            GridBrokerView.DataSource = DTBroker.DefaultView.ToTable
+            ' The grid follows DTBroker.DefaultView, so later RowFilter changes reach it.
+            GridBrokerView.DataSource = DTBroker
 
             GridView.BestFitColumns()
 
@@ -305,8 +307,9 @@ Public Class UcRSBrokerView
                 Exit Sub
             End If
 
-            Dim FormInitial As New FormRadarStockInitialBrokerHolding
-            FormInitial.ShowDialog()
+            Using FormInitial As New FormRadarStockInitialBrokerHolding
+                FormInitial.ShowDialog()
+            End Using
 
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -335,9 +338,11 @@ Public Class UcRSBrokerView
             ' without a stock.
             If CmbStockCode.Text <> "" Then
 
-                ' A blank combo compares the column with itself, e.g. fund F1 alone gives
-                ' "qFundCode = 'F1' AND qCPCode = qCPCode AND qCompanyID = qCompanyID".
-                DTBroker.DefaultView.RowFilter = "qFundCode = " & IIf(CmbFundCode.Text = "", "qFundCode", "'" & CmbFundCode.EditValue & "'") & " AND qCPCode = " & IIf(CmbCPCode.Text = "", "qCPCode", "'" & CmbCPCode.EditValue & "'") & " AND qCompanyID = " & IIf(CmbEntity.Text = "", "qCompanyID", "'" & CmbEntity.EditValue & "'")
+                ' A blank combo compares the column with itself, e.g. fund F1 alone adds
+                ' "qFundCode = 'F1' AND qCPCode = qCPCode AND qCompanyID = qCompanyID" after the
+                ' asset account type exclusion.
+                Dim stBreakField As String = FendarenServices.UtilityService.GetCompanySetting("ExcludedAssetAccTypeInBrokerView").ToUpper
+                DTBroker.DefaultView.RowFilter = "qAssetAccType Not In ('" & stBreakField.Replace(",", "','") & "') AND qFundCode = " & IIf(CmbFundCode.Text = "", "qFundCode", "'" & CmbFundCode.EditValue & "'") & " AND qCPCode = " & IIf(CmbCPCode.Text = "", "qCPCode", "'" & CmbCPCode.EditValue & "'") & " AND qCompanyID = " & IIf(CmbEntity.Text = "", "qCompanyID", "'" & CmbEntity.EditValue & "'")
 
             End If
 
@@ -352,16 +357,17 @@ Public Class UcRSBrokerView
         Try
             If IsDBNull(e.Value) = False Then
                 If e.Column.Name = "gvColAsPerCDS" Then
-                    DTBroker(e.RowHandle)("AsPerCDS") = e.Value
+                    Dim drCDS As DataRow = GridView.GetDataRow(e.RowHandle)
+                    drCDS("AsPerCDS") = e.Value
                     ' Variances is Unit minus the entered balance, e.g. Unit 1000 and As Per CDS
                     ' 950 give 50 and Checking "False" (pink); entering 1000 gives 0 and "True"
                     ' (green).
-                    DTBroker(e.RowHandle)("Variances") = DTBroker(e.RowHandle)("Unit") - e.Value
+                    drCDS("Variances") = drCDS("Unit") - e.Value
 
-                    If DTBroker(e.RowHandle)("Variances") <> 0 Then
-                        DTBroker(e.RowHandle)("Checking") = "False"
+                    If drCDS("Variances") <> 0 Then
+                        drCDS("Checking") = "False"
                     Else
-                        DTBroker(e.RowHandle)("Checking") = "True"
+                        drCDS("Checking") = "True"
                     End If
 
                 End If
