@@ -12,6 +12,7 @@ Public Class UcRSCancelOrder
     Private dtBoBizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Private dOriginalTotalUnit As Double = 0.0
     Private sGrpID As String = ""
+    Private sGrpStock As String = ""
     Private bFormLoaded As Boolean = False
 #End Region
 
@@ -108,7 +109,7 @@ Public Class UcRSCancelOrder
                 ' Index 0 is BUY and sends "SP"; any other index, including -1 when nothing is
                 ' selected, sends "SS". This deletion runs before the group's rows are fetched and
                 ' is not undone if a later step fails.
-                FendarenServiceRef.FendarenServices.RadarStockService.DeletePoolAllocationByStock_TrnCode(CmbStock.Text, IIf(CmbTranType.SelectedIndex = 0, "SP", "SS"))
+                FendarenServiceRef.FendarenServices.RadarStockService.DeletePoolAllocationByStock_TrnCode(sGrpStock, IIf(CmbTranType.SelectedIndex = 0, "SP", "SS"))
 
                 Dim dt As New FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
 
@@ -217,9 +218,10 @@ Public Class UcRSCancelOrder
     Private Sub BtnMoreDetails_Click(sender As Object, e As EventArgs) Handles BtnMoreDetails.Click
         Try
             'EDCS017
-            Dim FormStockDetails As New FormStockDetails
-            FormStockDetails.Set_Stock(CmbStock.Text)
-            FormStockDetails.ShowDialog()
+            Using FormStockDetails As New FormStockDetails
+                FormStockDetails.Set_Stock(CmbStock.Text)
+                FormStockDetails.ShowDialog()
+            End Using
             'EDCS017 END
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -298,13 +300,16 @@ Public Class UcRSCancelOrder
 
             Dim lResult As String
             lResult = frmEqtStkCancelOrdLst.GetResult
+            frmEqtStkCancelOrdLst.Dispose()
             Dim iRowCount As Integer
 
-            ' An empty result keeps the group chosen earlier, so closing the list without picking
-            ' anything reloads that group.
-            If Not String.IsNullOrEmpty(lResult) Then
-                sGrpID = lResult
+            ' An empty result leaves the screen as it was, so closing the list without picking
+            ' anything reloads no group.
+            If String.IsNullOrEmpty(lResult) Then
+                Exit Sub
             End If
+            sGrpID = lResult
+            sGrpStock = CmbStock.EditValue.ToString()
 
             If sGrpID = "" Then
                 Exit Sub
