@@ -6,10 +6,11 @@ Public Class UcRSCombineOrder
     Dim DTResult As New FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
     Dim DTOrder As New FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
     ''' <summary>
-    ''' This running total is shared by the OrderQty and AlloQty footer summaries and is reset at
-    ''' each Start.
+    ''' These running totals back the OrderQty and AlloQty footer summaries respectively and are
+    ''' reset at each Start.
     ''' </summary>
     Dim dCustomSum As Double
+    Dim dCustomSumAllo As Double
 
     Private Sub ApplyUIText()
         LblStockCode.Text = MYLanguage.Lbl_StockCode
@@ -142,19 +143,20 @@ Public Class UcRSCombineOrder
 
     Private Sub GridViewOrder_CustomSummaryCalculate(sender As Object, e As DevExpress.Data.CustomSummaryEventArgs) Handles GridViewOrder.CustomSummaryCalculate
         Try
+            Dim bAllo As Boolean = DirectCast(e.Item, DevExpress.XtraGrid.GridSummaryItem).FieldName = "AlloQty"
             If e.SummaryProcess = DevExpress.Data.CustomSummaryProcess.Start Then
-                dCustomSum = 0
+                If bAllo Then dCustomSumAllo = 0 Else dCustomSum = 0
             End If
 
             If e.SummaryProcess = DevExpress.Data.CustomSummaryProcess.Calculate Then
                 ' Only ticked rows count toward the footer totals. LoadGrid sets Select to False
                 ' on every row, so this never reads a null.
                 If sender.GetRowCellValue(e.RowHandle, "Select") Then
-                    dCustomSum += Convert.ToDecimal(e.FieldValue)
+                    If bAllo Then dCustomSumAllo += Convert.ToDecimal(e.FieldValue) Else dCustomSum += Convert.ToDecimal(e.FieldValue)
                 End If
             End If
             If e.SummaryProcess = DevExpress.Data.CustomSummaryProcess.Finalize Then
-                e.TotalValue = dCustomSum
+                e.TotalValue = IIf(bAllo, dCustomSumAllo, dCustomSum)
                 sender.BestFitColumns()
             End If
         Catch ex As Exception
@@ -270,8 +272,8 @@ Public Class UcRSCombineOrder
 
     Public Sub CombineOrder()
         Try
-            ' Complete is only reached after both updates, the message box and Init. An exception
-            ' before that leaves the scope without completing it.
+            ' Complete is only reached after both updates. An exception before that leaves the
+            ' scope without completing it.
             Dim sqlTrx As New Transactions.TransactionScope
             Using (sqlTrx)
                 Dim iCount As Integer = 0
@@ -370,15 +372,16 @@ Public Class UcRSCombineOrder
 
                         Else 'Found Combination
                             drX = DTResult(iRow)
+                            ' Each further order for a fund is merged into a quantity-weighted
+                            ' average price. Prices 10 and 12 at equal quantities give 11.
+                            If drX.OrderQty + DTOrder(n).OrderQty <> 0 Then
+                                drX.OrderPrice = Math.Round((drX.OrderQty * drX.OrderPrice + DTOrder(n).OrderQty * DTOrder(n).OrderPrice) / (drX.OrderQty + DTOrder(n).OrderQty), 12, MidpointRounding.AwayFromZero)
+                            End If
                             drX.OrderQty += DTOrder(n).OrderQty
-                            drX.OrderPrice += DTOrder(n).OrderPrice
-                            ' Each further order for a fund is added to the running price and the
-                            ' sum halved. Prices 10 and 12 give 11; a third order at 14 then gives
-                            ' (11 + 14) / 2 = 12.5.
-                            drX.OrderPrice = Math.Round(drX.OrderPrice / 2, 12, MidpointRounding.AwayFromZero)
+                            If drX.AlloQty + DTOrder(n).AlloQty <> 0 Then
+                                drX.AlloPrice = Math.Round((drX.AlloQty * drX.AlloPrice + DTOrder(n).AlloQty * DTOrder(n).AlloPrice) / (drX.AlloQty + DTOrder(n).AlloQty), 12, MidpointRounding.AwayFromZero)
+                            End If
                             drX.AlloQty += DTOrder(n).AlloQty
-                            drX.AlloPrice += DTOrder(n).AlloPrice
-                            drX.AlloPrice = Math.Round(drX.AlloPrice / 2, 12, MidpointRounding.AwayFromZero)
                             drX.OtherFee += FendarenServiceRef.FendarenServices.UtilityService.CurrencyRound(DTOrder(n).OtherFee, DTOrder(n).SettCurrency)
                         End If
 
@@ -473,12 +476,12 @@ Public Class UcRSCombineOrder
                 Next
 
                 FendarenServiceRef.FendarenServices.RadarStockService.UpdateFoEqtPositionTrn(DTResult)
-                MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ' Init clears DTResult and DTOrder, so the next combine starts with no merged
-                ' rows.
-                Init()
                 sqlTrx.Complete()
             End Using
+            MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' Init clears DTResult and DTOrder, so the next combine starts with no merged
+            ' rows.
+            Init()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw

@@ -790,8 +790,9 @@ Public Class ScreensOfPiece4Tests
         Assert.DoesNotContain("GRPC0003182", newGroup)
         Dim fund1 As DataRow = combined.Single(Function(r) CStr(r("qFundCode")) = "FUND01")
         Assert.Equal(3000D, CDec(fund1("OrderQty")))
-        Assert.Equal(2.05D, CDec(fund1("OrderPrice")))
-        Assert.Equal(6150D, CDec(fund1("OrderMV")))
+        ' 1,000 at 2.00 and 2,000 at 2.10 average to 2.0667 by quantity, worth 6,200.
+        Assert.Equal(2.066666666667D, CDec(fund1("OrderPrice")))
+        Assert.Equal(6200D, CDec(fund1("OrderMV")))
         Assert.Equal(500D, CDec(combined.Single(Function(r) CStr(r("qFundCode")) = "FUND02")("OrderQty")))
         ' The three orders combined are closed under the new group; the sell order stays as it was.
         Dim closed As DataRow() = orders.Where(Function(r) CStr(r("Uploaded")) = "C").ToArray()
