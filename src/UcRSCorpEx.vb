@@ -54,6 +54,10 @@ Public Class UcRSCorpEx
         End Try
 
     End Sub
+    Private Sub UcRSCorpEx_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        timer.Stop()
+        timer.Dispose()
+    End Sub
     Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs)
         Try
 
@@ -99,9 +103,10 @@ Public Class UcRSCorpEx
     Private Sub GridUC1_Add() Handles GridUC1._NewRecord
 
         Try
-            Dim FormEx As New FormRadarStockCorpEx
+            Using FormEx As New FormRadarStockCorpEx
 
-            FormEx.ShowDialog()
+                FormEx.ShowDialog()
+            End Using
             FillGrid()
 
         Catch ex As Exception
@@ -138,9 +143,10 @@ Public Class UcRSCorpEx
             ' A handle of -1 or lower means no data row is focused, and nothing is done.
             If GridUC1._GridView.FocusedRowHandle > -1 Then
                 If GridUC1._GridView.GetDataRow(GridUC1._GridView.FocusedRowHandle).Item("Manual").ToString = "YES" Then
-                    Dim FormEx As New FormRadarStockCorpEx
-                    FormEx.ImportManualData(GridUC1._GridView.GetDataRow(GridUC1._GridView.FocusedRowHandle).Item("qEvtID").ToString)
-                    FormEx.ShowDialog()
+                    Using FormEx As New FormRadarStockCorpEx
+                        FormEx.ImportManualData(GridUC1._GridView.GetDataRow(GridUC1._GridView.FocusedRowHandle).Item("qEvtID").ToString)
+                        FormEx.ShowDialog()
+                    End Using
                     FillGrid()
                 Else
                     MessageBox.Show("Only manual key-in event can be edited", MYLanguage.Str_ActionDeny, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -177,20 +183,21 @@ Public Class UcRSCorpEx
                 End If
             End If
 
-            timer.Start()
-
         Catch ex As Exception
 
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
 
+        Finally
+            timer.Start()
         End Try
 
     End Sub
     Private Sub FillGrid()
         Try
 
+            T = 0
             GridUC1._Grid.DataSource = Nothing
             DT = FendarenServices.RadarStockService.GetManualbyExDate(dtLstBoBizDate)
             ' Manual is not part of the fetched table; it is added to each newly fetched table
