@@ -376,7 +376,7 @@ Public Class UcRSFOEQTUpload
 
                 ' The save reads Broker1 and RuleMax through CDbl, which throws on an empty value,
                 ' so every row needs these zero defaults. The save takes ExchgRateSF from ERate,
-                ' which starts at 0 here, not from the ExchgRateSF column read from the sheet.
+                ' which starts as the sheet's ExchgRateSF value, or 0 when that cell is empty.
                 For i As Integer = 0 To DT_Excel.Rows.Count - 1 Step 1
                     DT_Excel(i).Item("Veto") = "False"
                     DT_Excel(i).Item("TPercent") = 0
@@ -393,7 +393,7 @@ Public Class UcRSFOEQTUpload
                     DT_Excel(i).Item("FundValue") = 0
                     DT_Excel(i).Item("InstructionID") = "N/A"
                     DT_Excel(i).Item("Remark") = ""
-                    DT_Excel(i).Item("ERate") = 0
+                    DT_Excel(i).Item("ERate") = If(IsDBNull(DT_Excel(i).Item("ExchgRateSF")), 0, DT_Excel(i).Item("ExchgRateSF"))
 
 
                 Next
