@@ -228,6 +228,7 @@ Partial Public Class UcRSOrderAmendment
                             oTxScope.Complete()
                         Catch ex As Exception
                             oTxScope.Dispose()
+                            Throw
                         End Try
                     End Using
                     If bSendEmailAlert = True Then
