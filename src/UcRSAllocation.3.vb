@@ -228,9 +228,9 @@ Partial Public Class UcRSAllocation
                 Dim strType As String
                 ' Any value other than "Buy" is sent as a sell.
                 strType = IIf(m_sBuySell = "Buy", "B", "S")
-                ' The focused row handle is used as an index into DT. This relies on the grid
-                ' showing DT rows in their original order, with no sorting or filtering.
-                fLimitDetails.Set_Parameters(DT(GridView.FocusedRowHandle).Item("qFundCode").ToString, CmbStock.EditValue.ToString, strType, "A", FendarenServices.RadarStockService.GetSettlementLength(CmbStock.EditValue.ToString), 1, TxtFinalPrice.EditValue)
+                ' The focused row handle is resolved to its data row, so sorting or filtering
+                ' the grid does not change which fund is used.
+                fLimitDetails.Set_Parameters(GridView.GetDataRow(GridView.FocusedRowHandle).Item("qFundCode").ToString, CmbStock.EditValue.ToString, strType, "A", FendarenServices.RadarStockService.GetSettlementLength(CmbStock.EditValue.ToString), 1, TxtFinalPrice.EditValue)
                 fLimitDetails.ShowDialog()
             End If
         Catch ex As Exception

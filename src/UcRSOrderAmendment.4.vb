@@ -4,6 +4,7 @@ Partial Public Class UcRSOrderAmendment
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
+        Dim strApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
 
             ' This local DataTable hides the class field DT for the rest of the method, so
@@ -11,7 +12,6 @@ Partial Public Class UcRSOrderAmendment
             ' grid.
             Dim DT As DataTable = FendarenServiceRef.FendarenServices.RadarStockService.GetStockDetails(CmbStock.Text, m_sBuySell)
 
-            Dim strApp As Microsoft.Office.Interop.Excel.Application
             Dim filepath As String = FendarenServiceRef.FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & "Radar_Stock_Deal_Instruction.xls"
 
             strApp = New Microsoft.Office.Interop.Excel.Application
@@ -72,6 +72,10 @@ Partial Public Class UcRSOrderAmendment
             strApp.WindowState = Microsoft.Office.Interop.Excel.XlWindowState.xlMaximized
 
         Catch ex As Exception
+            If strApp IsNot Nothing AndAlso Not strApp.Visible Then
+                strApp.DisplayAlerts = False
+                strApp.Quit()
+            End If
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
@@ -196,9 +200,9 @@ Partial Public Class UcRSOrderAmendment
                 Dim sDeal As String = If(m_sBuySell = "BUY", "B", "S")
 
 
-                ' The focused row handle is used directly as the index into DT. This only
-                ' matches while the grid shows DT's rows in their original order.
-                LimitDetailsForm.Set_Parameters(DT(GridView.FocusedRowHandle)("qFundCode").ToString, CmbStock.EditValue.ToString, _
+                ' The focused row handle is resolved to its data row, so sorting or filtering
+                ' the grid does not change which fund is used.
+                LimitDetailsForm.Set_Parameters(GridView.GetDataRow(GridView.FocusedRowHandle)("qFundCode").ToString, CmbStock.EditValue.ToString, _
                                                 sDeal, "O", FendarenServiceRef.FendarenServices.RadarStockService.GetSettlementLength(CmbStock.EditValue.ToString), _
                                                 1, TxtPrice.EditValue)
                 LimitDetailsForm.ShowDialog()
