@@ -60,10 +60,10 @@ Partial Public Class UcRSOrderAmendment
             CmbTranType.ResetBackColor()
 
             TxtPrice.Text = "0"
-            ' These assignments replace the business date set a few lines above, so the editors
-            ' start on the current date and time.
-            DtTradeDate.DateTime = Date.Now
-            DtSettleDate.DateTime = Date.Now
+            ' These assignments set the editors to the business date again, as a few lines above,
+            ' so the editors start on the business date.
+            DtTradeDate.DateTime = dtBoBizDate
+            DtSettleDate.DateTime = dtBoBizDate
             TxtLastPrice.Text = ""
             CmbBroker.SetMyValue("")
             TxtCPName.Text = ""
