@@ -25,6 +25,7 @@ Partial Public Class UcRSOrderAmendment
             frm.SetListMode("Amendment")
             frm.ShowDialog()
             sRefNo = frm.GetResult()
+            frm.Dispose()
 
             ' The order picker returned no reference, so only the daily threshold is refreshed and
             ' the current grid is kept.
@@ -45,7 +46,6 @@ Partial Public Class UcRSOrderAmendment
                 bPoolFundAllocation = False
             End If
 
-            Dim dt_Stock As DataTable = RadarStockService.GetStockDetails(CmbStock.Text, m_sBuySell)
             sOrderGrpID = DT(0)("OrderGrpID")
             ' Only "SP" is treated as a buy; every other transaction code is treated as a sell.
             If (DT(0)("qTrnCode") = "SP") Then 'BUY
@@ -57,6 +57,7 @@ Partial Public Class UcRSOrderAmendment
                 CmbTranType.SelectedIndex = 1
                 CmbTranType.BackColor = Drawing.Color.LightPink
             End If
+            Dim dt_Stock As DataTable = RadarStockService.GetStockDetails(CmbStock.Text, m_sBuySell)
 
             CmbBroker.SetMyValue(DT(0)("qCPCode"))
             TxtCPName.Text = UtilityService.GetDesc("CPName", "aaAAACounterPartySdf", "qCPCode", CmbBroker.Text, "")
