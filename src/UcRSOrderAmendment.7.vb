@@ -53,10 +53,10 @@ Partial Public Class UcRSOrderAmendment
                         dFOTotalValueAmt = LimitEngineService.GetDealerFOTotal(v_sFundCode, CmbStock.Text, v_sBroker, "VALUE", SecurityManager.CurrentUser.U_ID, "O")                 ' Front Office Total
                         dAvailableValueAmt = DT_CheckDealerLimit_Dealer(i).TransactionLimit + DT_CheckDealerLimit_Dealer(i).AdditionalLimit - dFOTotalValueAmt                                          ' Available Transaction Limit
                         ' The remaining value is turned into whole units by dividing by the price
-                        ' in TxtPrice and the exchange rate, rounding halves away from zero, with
-                        ' a negative result giving 0. With a rate of 1, 1000 left at a price of
-                        ' 2.50 gives 400 units.
-                        r_dValue = IIf(Math.Round(dAvailableValueAmt / (CDbl(TxtPrice.Text) * v_dERate), 0, MidpointRounding.AwayFromZero) < 0.0, 0, Math.Round(dAvailableValueAmt / CDbl(TxtPrice.Text) * v_dERate, 0, MidpointRounding.AwayFromZero))
+                        ' in TxtPrice and multiplying by the exchange rate, rounding halves away
+                        ' from zero, with a negative result giving 0. With a rate of 1, 1000 left
+                        ' at a price of 2.50 gives 400 units.
+                        r_dValue = IIf(Math.Round(dAvailableValueAmt / CDbl(TxtPrice.Text) * v_dERate, 0, MidpointRounding.AwayFromZero) < 0.0, 0, Math.Round(dAvailableValueAmt / CDbl(TxtPrice.Text) * v_dERate, 0, MidpointRounding.AwayFromZero))
                     End If
                 Next
             End If
