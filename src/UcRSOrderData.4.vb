@@ -301,9 +301,9 @@ Partial Public Class UcRSOrderData
                             ' 5,000, so a new quantity of 5,000 passes and 5,001 fails.
                             DealEqtAvailLimit = DealEqtAvailLimit + dsTran(0).OrderQty
 
-                            ' The dealer value limit and the current OrderCost are both scaled by
-                            ' ExchgRateSF before the quantity checks use them.
-                            dMaxLimit = Math.Round(dMaxLimit * dsTran(0).ExchgRateSF, 2) + (Math.Round(dsTran(0).OrderCost * dsTran(0).ExchgRateSF, 2, MidpointRounding.AwayFromZero))
+                            ' The dealer value limit is scaled by ExchgRateSF and the current
+                            ' OrderCost is added back before the quantity checks use them.
+                            dMaxLimit = Math.Round(dMaxLimit * dsTran(0).ExchgRateSF, 2) + (Math.Round(dsTran(0).OrderCost, 2, MidpointRounding.AwayFromZero))
 
                             ' The unit limit is checked before the value limit, so a breach of
                             ' both shows only the unit message.
