@@ -387,10 +387,11 @@ Partial Public Class UcRSOrderData
         End If
 
         Dim oExcelApp As Microsoft.Office.Interop.Excel.Application
-        Dim oExcelWorkBook As Microsoft.Office.Interop.Excel.Workbook
-        Dim oExcelWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
+        Dim oExcelWorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim oExcelWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
 
         oExcelApp = New Microsoft.Office.Interop.Excel.Application
+        Try
         oExcelWorkBook = oExcelApp.Workbooks.Add
 
         oExcelWorkSheet = oExcelWorkBook.ActiveSheet
@@ -425,18 +426,22 @@ Partial Public Class UcRSOrderData
 
         oExcelWorkBook.SaveAs(sArg)
 
+        Finally
         ' COM objects are released from innermost to outermost. The workbook is closed without
         ' saving because SaveAs has already written it, and GC.Collect lets any remaining wrappers
         ' finalize so the Excel process can exit.
-        ReleaseObject(oExcelWorkSheet)
+        If oExcelWorkSheet IsNot Nothing Then ReleaseObject(oExcelWorkSheet)
 
-        oExcelWorkBook.Close(SaveChanges:=False)
-        ReleaseObject(oExcelWorkBook)
+        If oExcelWorkBook IsNot Nothing Then
+            oExcelWorkBook.Close(SaveChanges:=False)
+            ReleaseObject(oExcelWorkBook)
+        End If
 
         oExcelApp.Quit()
         ReleaseObject(oExcelApp)
 
         GC.Collect()
+        End Try
     End Sub
 
     Private Sub ReleaseObject(ByVal o As Object)
