@@ -218,10 +218,9 @@ Partial Public Class UcRSOrderMultiFund
                         For iFund As Integer = 0 To dtFund.Rows.Count - 1
                             Dim strBreachID As String = FendarenServices.UtilityService.GetFendarenRunNo("BRT")
                             Dim drBreachApr As _FoAAABreachAprTrnRow = dtBreachApr.New_FoAAABreachAprTrnRow()
-                            ' Trade date, stock, price and exchange rate all come from the first
-                            ' order row. ExchgRateSF is set per fund row, so only the first row's
-                            ' rate is recorded here. The row exists because a fund is only listed
-                            ' if it has an "OB" order.
+                            ' Trade date, stock and price come from the first order row. The
+                            ' exchange rate is then taken from the fund's own rows below. The row
+                            ' exists because a fund is only listed if it has an "OB" order.
                             drBreachApr.TradeDate = dtPositionTrn(0).TradeDate
                             drBreachApr.qBreachID = strBreachID
                             drBreachApr.qFundCode = dtFund.AsEnumerable(iFund)("FundCode").ToString()
@@ -249,6 +248,7 @@ Partial Public Class UcRSOrderMultiFund
                                 If dtPositionTrn(iTrn).qFundCode.ToString() = dtFund.AsEnumerable(iFund)("FundCode").ToString() And dtPositionTrn(iTrn).Uploaded <> "A" Then
                                     dtPositionTrn(iTrn).qOrderBreachID = strBreachID
                                     dQty += CDbl(dtPositionTrn(iTrn).OrderQty)
+                                    drBreachApr.ExchangeRate = dtPositionTrn(iTrn).ExchgRateSF
                                 End If
                             Next
                             drBreachApr.FaceValue = CDec(dQty)
