@@ -68,6 +68,7 @@ Partial Public Class UcRSOrderMultiFund
             Me.GvColBroker5.Caption = frmRsBroker.Broker5
             HideUnUseBrokerColumn()
             RefreshValidBroker()
+            frmRsBroker.Dispose()
             frmRsBroker = Nothing
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
