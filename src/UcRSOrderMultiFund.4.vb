@@ -310,7 +310,11 @@ Partial Public Class UcRSOrderMultiFund
                             End If
                         End If
 
-                        DT(e.RowHandle).Item("TPercent") = CDbl(DT(e.RowHandle).Item("CPercent")) + ((CDbl(DT(e.RowHandle).Item("Broker1").ToString) + CDbl(DT(e.RowHandle).Item("Broker2").ToString) + CDbl(DT(e.RowHandle).Item("Broker3").ToString) + CDbl(DT(e.RowHandle).Item("Broker4").ToString) + CDbl(DT(e.RowHandle).Item("Broker5").ToString)) * (TxtPrice.Text / DT(e.RowHandle).Item("ERate").ToString)) * 100 / DT(e.RowHandle).Item("FundValue").ToString
+                        If CmbBuySell.SelectedIndex = 0 Then
+                            DT(e.RowHandle).Item("TPercent") = CDbl(DT(e.RowHandle).Item("CPercent")) + ((CDbl(DT(e.RowHandle).Item("Broker1").ToString) + CDbl(DT(e.RowHandle).Item("Broker2").ToString) + CDbl(DT(e.RowHandle).Item("Broker3").ToString) + CDbl(DT(e.RowHandle).Item("Broker4").ToString) + CDbl(DT(e.RowHandle).Item("Broker5").ToString)) * (TxtPrice.Text / DT(e.RowHandle).Item("ERate").ToString)) * 100 / DT(e.RowHandle).Item("FundValue").ToString
+                        Else
+                            DT(e.RowHandle).Item("TPercent") = CDbl(DT(e.RowHandle).Item("CPercent")) - ((CDbl(DT(e.RowHandle).Item("Broker1").ToString) + CDbl(DT(e.RowHandle).Item("Broker2").ToString) + CDbl(DT(e.RowHandle).Item("Broker3").ToString) + CDbl(DT(e.RowHandle).Item("Broker4").ToString) + CDbl(DT(e.RowHandle).Item("Broker5").ToString)) * (TxtPrice.Text / DT(e.RowHandle).Item("ERate").ToString)) * 100 / DT(e.RowHandle).Item("FundValue").ToString
+                        End If
                     End If
                 End If
                 ' The veto rule here matches the other columns: TPercent goes back to CPercent and
@@ -423,7 +427,7 @@ Partial Public Class UcRSOrderMultiFund
                                         DT(e.RowHandle).Item("Broker5") = 0
                                         DT(e.RowHandle).Item("TPercent") = CDbl(DT(e.RowHandle).Item("CPercent")) - ((CDbl(DT(e.RowHandle).Item("Broker1").ToString) + CDbl(DT(e.RowHandle).Item("Broker2").ToString) + CDbl(DT(e.RowHandle).Item("Broker3").ToString) + CDbl(DT(e.RowHandle).Item("Broker4").ToString) + CDbl(DT(e.RowHandle).Item("Broker5").ToString)) * (TxtPrice.Text / DT(e.RowHandle).Item("ERate").ToString)) * 100 / DT(e.RowHandle).Item("FundValue").ToString
                                     Else
-                                        DT(e.RowHandle).Item("Broker1") = ModClientUtility.OrderLotRounding(CmbSec.Text, Math.Round((((DT(e.RowHandle).Item("FundValue") * (DT(e.RowHandle).Item("TPercent") - DT(e.RowHandle).Item("CPercent"))) / 100) / (CDbl(TxtPrice.Text) / CDbl(DT(e.RowHandle).Item("ERate").ToString))), 0, MidpointRounding.AwayFromZero), False)
+                                        DT(e.RowHandle).Item("Broker1") = ModClientUtility.OrderLotRounding(CmbSec.Text, Math.Round((((DT(e.RowHandle).Item("FundValue") * (DT(e.RowHandle).Item("CPercent") - DT(e.RowHandle).Item("TPercent"))) / 100) / (CDbl(TxtPrice.Text) / CDbl(DT(e.RowHandle).Item("ERate").ToString))), 0, MidpointRounding.AwayFromZero), False)
                                         ' Broker1 is capped at CurrentHolding so the derived
                                         ' quantity cannot exceed what is held.
                                         If DT(e.RowHandle).Item("Broker1") > DT(e.RowHandle).Item("CurrentHolding") Then DT(e.RowHandle).Item("Broker1") = DT(e.RowHandle).Item("CurrentHolding")
