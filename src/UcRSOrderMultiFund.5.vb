@@ -96,15 +96,21 @@ Partial Class UcRSOrderMultiFund
                 Else
                     Dim sCode As String
 
-                    ' The fund code is read from DT indexed by the grid row handle, not through
-                    ' the grid, so it belongs to the drawn row only while handles line up with DT
-                    ' positions.
-                    sCode = DT(e.RowHandle).Item("qFundCode").ToString
+                    ' The fund code is read from the data row behind the grid row handle, so it
+                    ' belongs to the drawn row even when the grid is sorted or filtered.
+                    sCode = GridView.GetDataRow(e.RowHandle).Item("qFundCode").ToString
 
-                    ' A broker not allowed for this fund is greyed whatever amount it holds.
+                    ' A broker not allowed for this fund is flagged red if it holds an amount,
+                    ' and greyed otherwise.
                     If Not CheckValidBroker(sCode, 1) Then
-                        e.Appearance.BackColor = Color.Gainsboro
-                        e.Appearance.ForeColor = Color.Black
+                        If CDbl(e.CellValue) > 0 Then
+                            e.Appearance.BackColor = Color.Red
+
+                            e.Appearance.ForeColor = Color.White
+                        Else
+                            e.Appearance.BackColor = Color.Gainsboro
+                            e.Appearance.ForeColor = Color.Black
+                        End If
                     Else
                         ' With the third trading-mode entry selected, an allowed broker cell is
                         ' plain yellow whatever the row total.
@@ -200,13 +206,12 @@ Partial Class UcRSOrderMultiFund
                 Else
                     Dim sCode As String
 
-                    sCode = DT(e.RowHandle).Item("qFundCode").ToString
+                    sCode = GridView.GetDataRow(e.RowHandle).Item("qFundCode").ToString
 
-                    ' A disallowed broker that still holds an amount is flagged red. CInt rounds
-                    ' before the test: 0.4 and 0.5 both give 0 and stay grey, while 0.6 gives 1
-                    ' and turns red.
+                    ' A disallowed broker that still holds any positive amount, fractional or
+                    ' not, is flagged red.
                     If Not CheckValidBroker(sCode, 2) Then
-                        If CInt(e.CellValue) > 0 Then
+                        If CDbl(e.CellValue) > 0 Then
                             e.Appearance.BackColor = Color.Red
 
                             e.Appearance.ForeColor = Color.White
@@ -297,12 +302,12 @@ Partial Class UcRSOrderMultiFund
 
                     Dim sCode As String
 
-                    sCode = DT(e.RowHandle).Item("qFundCode").ToString
+                    sCode = GridView.GetDataRow(e.RowHandle).Item("qFundCode").ToString
 
-                    ' A disallowed Broker3 with an amount is red and without one is grey, rounded
-                    ' by CInt as for Broker2.
+                    ' A disallowed Broker3 with any positive amount is red and without one is grey, as
+                    ' for Broker2.
                     If Not CheckValidBroker(sCode, 3) Then
-                        If CInt(e.CellValue) > 0 Then
+                        If CDbl(e.CellValue) > 0 Then
                             e.Appearance.BackColor = Color.Red
 
                             e.Appearance.ForeColor = Color.White
@@ -393,12 +398,12 @@ Partial Class UcRSOrderMultiFund
                 Else
                     Dim sCode As String
 
-                    sCode = DT(e.RowHandle).Item("qFundCode").ToString
+                    sCode = GridView.GetDataRow(e.RowHandle).Item("qFundCode").ToString
 
-                    ' A disallowed Broker4 with an amount is red and without one is grey, rounded
-                    ' by CInt as for Broker2.
+                    ' A disallowed Broker4 with any positive amount is red and without one is grey, as
+                    ' for Broker2.
                     If Not CheckValidBroker(sCode, 4) Then
-                        If CInt(e.CellValue) > 0 Then
+                        If CDbl(e.CellValue) > 0 Then
                             e.Appearance.BackColor = Color.Red
 
                             e.Appearance.ForeColor = Color.White
@@ -488,12 +493,12 @@ Partial Class UcRSOrderMultiFund
                 Else
                     Dim sCode As String
 
-                    sCode = DT(e.RowHandle).Item("qFundCode").ToString
+                    sCode = GridView.GetDataRow(e.RowHandle).Item("qFundCode").ToString
 
-                    ' A disallowed Broker5 with an amount is red and without one is grey, rounded
-                    ' by CInt as for Broker2.
+                    ' A disallowed Broker5 with any positive amount is red and without one is grey, as
+                    ' for Broker2.
                     If Not CheckValidBroker(sCode, 5) Then
-                        If CInt(e.CellValue) > 0 Then
+                        If CDbl(e.CellValue) > 0 Then
                             e.Appearance.BackColor = Color.Red
 
                             e.Appearance.ForeColor = Color.White
