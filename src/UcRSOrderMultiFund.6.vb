@@ -36,9 +36,10 @@ Partial Public Class UcRSOrderMultiFund
 
             breachDT = FendarenServiceRef.FendarenServices.RadarStockService.GetLimitBreachesMultiFund(DT, CmbSec.Text, buysell, TxtPrice.Text, "O")
             If breachDT.Rows.Count > 0 Then
-                Dim ShowBreach As New FormBreachDetails
-                ShowBreach.SetDataTable(breachDT, "EQT", "", "", "", 0)
-                ShowBreach.ShowDialog()
+                Using ShowBreach As New FormBreachDetails
+                    ShowBreach.SetDataTable(breachDT, "EQT", "", "", "", 0)
+                    ShowBreach.ShowDialog()
+                End Using
             Else
                 XtraMessageBox.Show(MYLanguage.Str_NoBreachFound, "", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
