@@ -180,7 +180,7 @@ Partial Public Class UcRSAllocation
 
     Private Sub TxtFinalPrice_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFinalPrice.EditValueChanged
         Try
-            If TxtFinalPrice.Text.Length <> 0 Then
+            If TxtFinalPrice.Text.Length <> 0 AndAlso Not TxtFinalPrice.ContainsFocus AndAlso IsNumeric(TxtFinalPrice.Text) Then
                 ' This formats to eight decimals with a leading zero, so .5 becomes "0.50000000".
                 TxtFinalPrice.Text = FormatNumber(TxtFinalPrice.Text, 8, TriState.True, , TriState.True)
             End If

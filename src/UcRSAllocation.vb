@@ -235,6 +235,7 @@ Partial Public Class UcRSAllocation
     ''' </summary>
     Private Sub TxtFinalPrice_Validated(sender As Object, e As System.EventArgs) Handles TxtFinalPrice.Validated
         Try
+            TxtFinalPrice_EditValueChanged(sender, e)
             UpdateTxtAlloPriceToGridAlloPrice()
 
             ValidateTranPrice(False, "")

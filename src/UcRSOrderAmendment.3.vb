@@ -260,6 +260,7 @@ Partial Public Class UcRSOrderAmendment
 
     Private Sub TxtPrice_Validated(sender As Object, e As EventArgs) Handles TxtPrice.Validated
         Try
+            TxtPrice_EditValueChanged(sender, e)
             Call ValidateTranPrice()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

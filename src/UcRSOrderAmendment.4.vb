@@ -117,12 +117,12 @@ Partial Public Class UcRSOrderAmendment
     End Sub
     Private Sub TxtPrice_EditValueChanged(sender As Object, e As EventArgs) Handles TxtPrice.EditValueChanged
         Try
-            If TxtPrice.Text.Length > 0 Then
+            If TxtPrice.Text.Length > 0 AndAlso Not TxtPrice.ContainsFocus AndAlso IsNumeric(TxtPrice.Text) Then
                 ' Writing Text here changes the value again, but reformatting text that is
                 ' already formatted gives the same string, so the event settles after one more
                 ' pass. For example, "1234.5" becomes "1,234.50000000" with eight decimals, a
-                ' leading zero and digit grouping. Text that is not numeric throws and goes to
-                ' the handler.
+                ' leading zero and digit grouping. Text still being typed waits for Validated,
+                ' and text that is not numeric is left as it is.
                 TxtPrice.Text = FormatNumber(TxtPrice.Text, 8, TriState.True, TriState.UseDefault, TriState.True)
             End If
         Catch ex As Exception

@@ -100,6 +100,7 @@ Partial Public Class UcRSOrderMultiFund
 
     Private Sub TxtPrice_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtPrice.Validated
         Try
+            TxtPrice_EditValueChanged(sender, e)
             ' Unless trading mode index 2 is selected, a new price discards every fund's
             ' allocation. Quantity, BuySell and all broker splits go to 0, and TPercent is
             ' restored from CPercent, so nothing split at the old price survives.
@@ -127,10 +128,11 @@ Partial Public Class UcRSOrderMultiFund
 
     Private Sub TxtPrice_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPrice.EditValueChanged
         Try
-            If TxtPrice.Text.Length > 0 Then
+            If TxtPrice.Text.Length > 0 AndAlso Not TxtPrice.ContainsFocus AndAlso IsNumeric(TxtPrice.Text) Then
                 ' Eight decimals with a leading digit and grouped thousands, so "1234.5" becomes
                 ' "1,234.50000000". Setting Text raises this event again, but reformatting an
-                ' already formatted value gives the same string. Empty text is skipped.
+                ' already formatted value gives the same string. Empty or non-numeric text is
+                ' skipped, and text still being typed waits for Validated.
                 TxtPrice.Text = FormatNumber(TxtPrice.Text, 8, TriState.True, TriState.UseDefault, TriState.True)
             End If
         Catch ex As Exception
@@ -162,7 +164,7 @@ Partial Public Class UcRSOrderMultiFund
                     Dim FrmLimit As New FormLimitDetails
                     ' Index 0 means buy; any other index is sent as "S".
                     Dim BuySell As String = IIf(CmbBuySell.SelectedIndex = 0, "B", "S")
-                    FrmLimit.Set_Parameters(DT(GridView.FocusedRowHandle)("qFundCode").ToString, CmbSec.EditValue.ToString, _
+                    FrmLimit.Set_Parameters(GridView.GetFocusedRowCellValue("qFundCode").ToString, CmbSec.EditValue.ToString, _
                                                BuySell, "O", FendarenServices.RadarStockService.GetSettlementLength(CmbSec.EditValue.ToString), _
                                                1, TxtPrice.Text)
 

@@ -170,6 +170,7 @@ Partial Public Class UcRSReAllocation
 
     Private Sub TxtFinalPrice_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles TxtFinalPrice.Validated
         Try
+            TxtFinalPrice_EditValueChanged(sender, e)
             UpdateTxtAlloPriceToGridAlloPrice()
             ValidateTranPrice(False, "")
         Catch ex As Exception

@@ -176,7 +176,7 @@ Partial Public Class UcRSReAllocation
 
     Private Sub TxtFinalPrice_EditValueChanged(sender As Object, e As EventArgs) Handles TxtFinalPrice.EditValueChanged
         Try
-            If TxtFinalPrice.Text.Length <> 0 Then
+            If TxtFinalPrice.Text.Length <> 0 AndAlso Not TxtFinalPrice.ContainsFocus AndAlso IsNumeric(TxtFinalPrice.Text) Then
                 ' Eight decimals, a leading zero, and parentheses for negatives. For example,
                 ' "2.5" becomes "2.50000000".
                 TxtFinalPrice.Text = FormatNumber(TxtFinalPrice.Text, 8, TriState.True, TriState.True)
