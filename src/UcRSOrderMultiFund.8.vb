@@ -146,6 +146,7 @@ Partial Public Class UcRSOrderMultiFund
                 GvColBroker3.Caption = frm.Broker3()
                 GvColBroker4.Caption = frm.Broker4()
                 GvColBroker5.Caption = frm.Broker5()
+                frm.Dispose()
                 frm = Nothing
                 ' Read again after the dialog, so a saved favourite row overrides the captions the
                 ' dialog returned.
@@ -378,11 +379,13 @@ Partial Public Class UcRSOrderMultiFund
 
                 ' The current DT is the engine's input, and the returned table becomes DT for
                 ' later calls.
-                DT = FendarenServices.RadarStockService.GetLatestLimitEngine(v_strTranType, "O", v_dblPrice, CmbSec.Text, DT, v_bSaveCheck, False)
-
-                If v_bSaveCheck = False Then
-                    SplashScreenManager.CloseForm(False)
-                End If
+                Try
+                    DT = FendarenServices.RadarStockService.GetLatestLimitEngine(v_strTranType, "O", v_dblPrice, CmbSec.Text, DT, v_bSaveCheck, False)
+                Finally
+                    If v_bSaveCheck = False Then
+                        SplashScreenManager.CloseForm(False)
+                    End If
+                End Try
 
                 ' Clearing DataSource first makes the grid rebind even if the same table instance
                 ' comes back.
@@ -391,7 +394,8 @@ Partial Public Class UcRSOrderMultiFund
 
                 ' The freeze column is shown only when the total is above zero. For example, rows
                 ' holding 0 and 500 sum to 500, so the column shows; all zeros hide it.
-                If CDbl(DT.Compute("Sum(FreezeHolding)", String.Empty)) > 0.0 Then
+                Dim v_objFreezeSum As Object = DT.Compute("Sum(FreezeHolding)", String.Empty)
+                If Not IsDBNull(v_objFreezeSum) AndAlso CDbl(v_objFreezeSum) > 0.0 Then
                     GvColFreezeHolding.Visible = True
                 Else
                     GvColFreezeHolding.Visible = False
