@@ -157,8 +157,8 @@ Partial Public Class UcRSOrderMultiFund
 
             If DT_Limit.Rows.Count > 0 Then
 
-                ' Once a Sector row sets this to "N/A", it stays "N/A" for every later row in the
-                ' loop.
+                ' A Sector row sets this to "N/A"; Fund and SecCode rows set it back to the chosen
+                ' security.
                 Dim v_sSecCode As String = 0
 
                 v_sSecCode = CmbSec.Text
@@ -168,11 +168,13 @@ Partial Public Class UcRSOrderMultiFund
 
                         If DT_Limit(i).CheckLevel = eDealerLimitLevel.Fund Then
                             v_sBroker = sBroker
+                            v_sSecCode = CmbSec.Text
                         ElseIf DT_Limit(i).CheckLevel = eDealerLimitLevel.Sector Then
                             v_sBroker = "N/A"
                             v_sSecCode = "N/A"
                         ElseIf DT_Limit(i).CheckLevel = eDealerLimitLevel.SecCode Then
                             v_sBroker = "N/A"
+                            v_sSecCode = CmbSec.Text
                         End If
 
                         ' When several active rows share a type, each later row overwrites the
@@ -209,7 +211,7 @@ Partial Public Class UcRSOrderMultiFund
 
                             End If
 
-                            r_dValue = IIf(Math.Round(dLimitValue / (TxtPrice.Text * v_dERate), 0, MidpointRounding.AwayFromZero) < 0, 0, Math.Round(dLimitValue / TxtPrice.Text * v_dERate, 0, MidpointRounding.AwayFromZero))
+                            r_dValue = IIf(Math.Round(dLimitValue / TxtPrice.Text * v_dERate, 0, MidpointRounding.AwayFromZero) < 0, 0, Math.Round(dLimitValue / TxtPrice.Text * v_dERate, 0, MidpointRounding.AwayFromZero))
 
                         End If
 
