@@ -13,6 +13,7 @@ Partial Public Class UcRSOrderSingleFund
     Private DT As New DataTable
     Private DTValidBroker As New DataTable
     Private DTBreachApprovalStatus As New DataTable
+    Private sLoadedFundCode As String = ""
 
 
     ''' <summary>
@@ -37,6 +38,7 @@ Partial Public Class UcRSOrderSingleFund
         TxtFundCurrency.Text = ""
         TxtFundValue.Text = ""
         CmbFundCode.SetMyValue("")
+        sLoadedFundCode = ""
     End Sub
 
     ''' <summary>
@@ -191,7 +193,10 @@ Partial Public Class UcRSOrderSingleFund
                 Dim result = MessageBox.Show("This will reset all data in the grid, proceed?", "Reset", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
                 ' Answering No keeps the previous fund's details and orders on screen.
-                If result = DialogResult.No Then Return
+                If result = DialogResult.No Then
+                    CmbFundCode.SetMyValue(sLoadedFundCode)
+                    Return
+                End If
             End If
 
             ' Fund details load before the orders. If this call throws, the grid still holds the
@@ -203,6 +208,7 @@ Partial Public Class UcRSOrderSingleFund
             ' first.
             GridOrder.DataSource = Nothing
             GridOrder.DataSource = DT
+            sLoadedFundCode = CmbFundCode.Text
             GridView.BestFitColumns()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

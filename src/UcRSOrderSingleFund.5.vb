@@ -112,6 +112,7 @@ Partial Public Class UcRSOrderSingleFund
                 ' the check. Only the first broker column is checked here.
                 If strFundCode <> "" Then
                     CmbFundCode.SetMyValue(strFundCode)
+                    sLoadedFundCode = strFundCode
                     LoadFundDetails(strFundCode)
                     If CheckValidBroker(CmbFundCode.Text, 1) = False Then
                         strInvalidBroker = gvColBroker1.Caption
