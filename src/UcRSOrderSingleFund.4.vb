@@ -11,8 +11,8 @@ Partial Public Class UcRSOrderSingleFund
         ' Otherwise only the broker columns get a colour, by whether that broker slot is valid for
         ' the fund.
         If e.Column.FieldName = "TradeDate" Or e.Column.FieldName = "ERate" Or e.Column.FieldName = "TPercent" Or e.Column.FieldName = "SettleDate" Or e.Column.FieldName = "OrderQty" Or e.Column.FieldName = "Price" Or e.Column.FieldName = "Broker1" Or e.Column.FieldName = "Broker2" Or e.Column.FieldName = "Broker3" Or e.Column.FieldName = "Broker4" Or e.Column.FieldName = "Broker5" Then
-            Dim sVeto As String = GridView.GetRowCellValue(e.RowHandle, "Veto")
-            Dim sBuySell As String = GridView.GetRowCellValue(e.RowHandle, "BuySell")
+            Dim sVeto As String = Convert.ToString(GridView.GetRowCellValue(e.RowHandle, "Veto"))
+            Dim sBuySell As String = Convert.ToString(GridView.GetRowCellValue(e.RowHandle, "BuySell"))
             ' A null or empty Veto also differs from "True", so such rows are greyed.
             If sVeto <> "True" Then
                 e.Appearance.BackColor = Color.Gainsboro
@@ -59,7 +59,7 @@ Partial Public Class UcRSOrderSingleFund
         End If
 
         If e.Column.FieldName = "RuleMax" Then
-            Dim sVeto As String = GridView.GetRowCellValue(e.RowHandle, "Veto")
+            Dim sVeto As String = Convert.ToString(GridView.GetRowCellValue(e.RowHandle, "Veto"))
             ' OrderQty, RuleMax and Threshold must hold numbers, because they are converted
             ' straight to Double.
             Dim dOrderQty As Double = GridView.GetRowCellValue(e.RowHandle, "OrderQty")
@@ -102,6 +102,7 @@ Partial Public Class UcRSOrderSingleFund
         ' choice changes.
         LoadValidBroker()
         GridView.BestFitColumns()
+        oDialog.Dispose()
         oDialog = Nothing
     End Sub
 
@@ -137,6 +138,7 @@ Partial Public Class UcRSOrderSingleFund
                 ' is added.
                 If DT(i)("qStockCode") = oStock.Get_SelectedSecCode Then
                     MessageBox.Show("Security are already in the list", "Security Exist", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    oStock.Dispose()
                     Exit Sub
                 End If
             Next
@@ -148,9 +150,10 @@ Partial Public Class UcRSOrderSingleFund
             GridOrder.DataSource = DT
             GridView.BestFitColumns()
             ' The new row is taken to be the last one in DT.
-            GridView.FocusedRowHandle = DT.Rows.Count - 1
+            GridView.FocusedRowHandle = GridView.GetRowHandle(DT.Rows.Count - 1)
             LoadStockDetails()
         End If
+        oStock.Dispose()
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click

@@ -145,8 +145,8 @@ Partial Public Class UcRSOrderSingleFund
                 GridOrder.DataSource = DT
                 GridView.BestFitColumns()
 
-                ' Focuses the last row. With no rows this gives -1.
-                GridView.FocusedRowHandle = DT.Rows.Count - 1
+                ' Focuses the last row of DT, wherever the view shows it.
+                GridView.FocusedRowHandle = GridView.GetRowHandle(DT.Rows.Count - 1)
 
                 If strInvalidBroker <> "" Then
                     MessageBox.Show("Invalid Counter Party : " & strInvalidBroker, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
