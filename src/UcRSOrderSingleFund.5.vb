@@ -15,6 +15,7 @@ Partial Public Class UcRSOrderSingleFund
     Private Sub btnBatchUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBatchUpload.Click
 
         Try
+            xlApp = Nothing
             Initial()
 
             Dim bValid As Boolean = True
@@ -57,22 +58,22 @@ Partial Public Class UcRSOrderSingleFund
 
                 ' Only "SS" and "SP" are accepted. Other codes are gathered into a comma-separated
                 ' list so every bad code is reported together, rather than stopping at the first.
-                If xlApp.Range("E" & iRow).Value.ToString = "SS" Or xlApp.Range("E" & iRow).Value.ToString = "SP" Then
+                If Convert.ToString(xlApp.Range("E" & iRow).Value) = "SS" Or Convert.ToString(xlApp.Range("E" & iRow).Value) = "SP" Then
                 Else
                     If strInvalidTransCode = "" Then
-                        strInvalidTransCode = xlApp.Range("E" & iRow).Value.ToString
+                        strInvalidTransCode = Convert.ToString(xlApp.Range("E" & iRow).Value)
                     Else
-                        strInvalidTransCode = strInvalidTransCode & ", " & xlApp.Range("E" & iRow).Value.ToString
+                        strInvalidTransCode = strInvalidTransCode & ", " & Convert.ToString(xlApp.Range("E" & iRow).Value)
                     End If
                     bValid = False
                 End If
 
                 ' A lookup result of "0" is treated as an unknown fund.
-                If FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qFundCode", "aaAAAFundSdf", "qFundCode", xlApp.Range("F" & iRow).Value.ToString) = "0" Then
+                If FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qFundCode", "aaAAAFundSdf", "qFundCode", Convert.ToString(xlApp.Range("F" & iRow).Value)) = "0" Then
                     If strInvalidFund = "" Then
-                        strInvalidFund = xlApp.Range("F" & iRow).Value.ToString
+                        strInvalidFund = Convert.ToString(xlApp.Range("F" & iRow).Value)
                     Else
-                        strInvalidFund = strInvalidFund & ", " & xlApp.Range("F" & iRow).Value.ToString
+                        strInvalidFund = strInvalidFund & ", " & Convert.ToString(xlApp.Range("F" & iRow).Value)
                     End If
                     bValid = False
                 Else
@@ -94,10 +95,10 @@ Partial Public Class UcRSOrderSingleFund
                 Dim strError As String = ""
                 ' A veto error ends the scan at this row and shows its own message. Because bValid
                 ' is then False, the summary of codes gathered so far is also shown afterwards.
-                FendarenServiceRef.FendarenServices.LimitEngineService.GetVetoByFundStock(xlApp.Range("F" & iRow).Value.ToString, xlApp.Range("A" & iRow).Value.ToString, strError)
+                FendarenServiceRef.FendarenServices.LimitEngineService.GetVetoByFundStock(Convert.ToString(xlApp.Range("F" & iRow).Value), xlApp.Range("A" & iRow).Value.ToString, strError)
 
                 If strError <> "" Then
-                    MessageBox.Show("Veto Failed at Row " & iRow.ToString & " - " & strError & ", Stock Code = " & xlApp.Range("C" & iRow).Value.ToString, "Veto Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Veto Failed at Row " & iRow.ToString & " - " & strError & ", Stock Code = " & xlApp.Range("A" & iRow).Value.ToString, "Veto Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     bValid = False
                     Exit For
                 End If
@@ -189,9 +190,9 @@ Partial Public Class UcRSOrderSingleFund
             End If
 
         Catch ex As Exception
-            ' Excel is closed only when the policy asks for a rethrow, and the exception is then
-            ' raised again.
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            ' Excel is closed whenever it was started here, and the exception is raised again
+            ' when the policy asks for a rethrow.
+            If xlApp IsNot Nothing Then
                 Dim intPID As Int32                ' Process ID
                 Dim hWnd As IntPtr = IntPtr.Zero   ' Window handle
 
@@ -205,7 +206,9 @@ Partial Public Class UcRSOrderSingleFund
                 GetWindowThreadProcessId(hWnd, intPID)
 
                 Process.GetProcessById(intPID).Kill()
-
+                xlApp = Nothing
+            End If
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -312,6 +315,7 @@ Partial Public Class UcRSOrderSingleFund
                 gvColBroker3.Caption = frm.Broker3
                 gvColBroker4.Caption = frm.Broker4
                 gvColBroker5.Caption = frm.Broker5
+                frm.Dispose()
                 frm = Nothing
 
                 pDT = FendarenServiceRef.FendarenServices.SDFEquityService.GetFavBrokerByUserID(FendarenServiceRef.SecurityManager.CurrentUser.U_ID)
