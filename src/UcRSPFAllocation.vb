@@ -53,6 +53,7 @@ Public Class UcRSPFAllocation
                 frmRSPOAL.ShowDialog()
                 ' An empty result ends the flow, and the grid is still reloaded below.
                 Dim str_sqlstring As String = frmRSPOAL.GetResult
+                frmRSPOAL.Dispose()
                 'initial form allocation.
                 If str_sqlstring.Length > 0 Then
                     Dim AllocateForm As New FormRSPoolSubPoolAllocation
@@ -61,6 +62,7 @@ Public Class UcRSPFAllocation
                     Dim str_actual As String = "", str_exclude As String = ""
 
                     AllocateForm.Get_Result(str_actual, str_exclude)
+                    AllocateForm.Dispose()
                     ' Leaving here skips the reload at the end, so the grid keeps its old figures.
                     If str_actual = vbNullString Then Exit Sub
                     If GvTrade.GetRowCellDisplayText(GvTrade.FocusedRowHandle, "qTrnCode").ToString.ToUpper = "BUY" Then
@@ -72,6 +74,7 @@ Public Class UcRSPFAllocation
                         Dim double_ExchangeRate As Double = GvTrade.GetRowCellDisplayText(GvTrade.FocusedRowHandle, "ExchangeRate")
                         bAllocation.Set_Parameter(stock_code, "BUY", double_ExchangeRate, str_sqlstring, double_CashAvailable, str_actual, str_exclude)
                         bAllocation.ShowDialog()
+                        bAllocation.Dispose()
                     Else
                         Dim bAllocation As New FormRSPoolAllocationManual
                         Dim stock_code As String = GvTrade.GetRowCellDisplayText(GvTrade.FocusedRowHandle, "qStockCode")
@@ -84,6 +87,7 @@ Public Class UcRSPFAllocation
                         Else
                             bAllocation.ShowDialog()
                         End If
+                        bAllocation.Dispose()
 
                     End If
 
@@ -123,9 +127,9 @@ Public Class UcRSPFAllocation
 
             TxtTotalCashAvailable.Text = FormatNumber(FendarenServices.RadarStockService.GetPoolFundCashAvailable("CYDATRA", 1, "A"), 2, TriState.False, TriState.UseDefault, TriState.True)
             ' The two formatted texts are parsed back and rounded to a whole percent, e.g.
-            ' 250,000.00 / 1,000,000.00 gives "25 %". A zero pool total does not throw here, since
-            ' Double division yields infinity or NaN.
-            TxtCashBalPct.Text = Math.Round(CDbl(TxtTotalCashAvailable.Text) / CDbl(TxtTotalPoolCash.Text) * 100, 0).ToString & " %"
+            ' 250,000.00 / 1,000,000.00 gives "25 %". A zero pool total leaves the percentage
+            ' blank.
+            TxtCashBalPct.Text = If(CDbl(TxtTotalPoolCash.Text) = 0, String.Empty, Math.Round(CDbl(TxtTotalCashAvailable.Text) / CDbl(TxtTotalPoolCash.Text) * 100, 0).ToString & " %")
 
         Catch ex As Exception
             ' Errors are handled here, so callers' own handlers do not see them unless the policy
