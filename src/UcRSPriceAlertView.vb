@@ -526,7 +526,7 @@ Public Class UcRSPriceAlertView
                     client.DownloadFile(url, "quotes.csv")
 
                     If File.Exists("quotes.csv") Then
-                        Dim sr As StreamReader = New StreamReader("quotes.csv")
+                        Using sr As StreamReader = New StreamReader("quotes.csv")
                         While sr.Peek <> -1
                             Dim csv As String = sr.ReadLine
 
@@ -563,6 +563,7 @@ Public Class UcRSPriceAlertView
                         End While
 
                         sr.Close()
+                        End Using
                     End If
 
                     If File.Exists("quotes.csv") Then
@@ -625,7 +626,7 @@ Public Class UcRSPriceAlertView
             client.DownloadFile(url, "quotes.csv")
 
             If File.Exists("quotes.csv") Then
-                Dim sr As StreamReader = New StreamReader("quotes.csv")
+                Using sr As StreamReader = New StreamReader("quotes.csv")
                 While sr.Peek <> -1
                     Dim csv As String = sr.ReadLine
 
@@ -648,6 +649,7 @@ Public Class UcRSPriceAlertView
                     End If
                 End While
                 sr.Close()
+                End Using
             End If
 
             If File.Exists("quotes.csv") Then
@@ -791,7 +793,7 @@ Public Class UcRSPriceAlertView
                     clients.DownloadFile(url, "quotes.csv")
 
                     If File.Exists("quotes.csv") Then
-                        Dim sr As StreamReader = New StreamReader("quotes.csv")
+                        Using sr As StreamReader = New StreamReader("quotes.csv")
 
                         Dim arrSplit As String() = ParamSymbolString.Split("+")
 
@@ -813,11 +815,11 @@ Public Class UcRSPriceAlertView
                                 If data.Length = 2 Then
 
                                     For b As Integer = 0 To arrSplit.Length - 1
-                                        ' Contains matches the symbol anywhere inside a
-                                        ' "code,symbol" entry, and the first entry that contains
+                                        ' The symbol must equal the symbol part of a
+                                        ' "code,symbol" entry, and the first entry that matches
                                         ' it wins. The Exit For below then stops the search.
-                                        If arrSplit(b).Contains(SymbolString) Then
-                                            Dim SplitCode As String() = arrSplit(b).Split(",")
+                                        Dim SplitCode As String() = arrSplit(b).Split(",")
+                                        If SplitCode(SplitCode.Length - 1).Equals(SymbolString) Then
                                             Dim qStockCode As String = SplitCode(0)
 
                                             For k As Integer = 0 To tblPriceAlert.Rows.Count - 1
@@ -838,6 +840,7 @@ Public Class UcRSPriceAlertView
 
                         End While
                         sr.Close()
+                        End Using
 
 
                     End If
