@@ -61,9 +61,9 @@ Partial Public Class UcRSReAllocation
         Try
             Dim dTotalTradeValue As Double = 0
             For i As Integer = 0 To DT.Rows.Count - 1
-                ' The total is the negated sum of each row's NetProceed divided by its ERate. For
-                ' example, NetProceed -1000 at ERate 4 adds 250.
-                dTotalTradeValue -= CDbl(DT(i)("NetProceed")) / IIf(CDbl(DT(i)("ERate")) = 0, 0, CDbl(DT(i)("ERate")))
+                ' The total is the negated sum of each row's NetProceed divided by its ERate, over the
+                ' rows with a non-zero ERate. For example, NetProceed -1000 at ERate 4 adds 250.
+                If CDbl(DT(i)("ERate")) <> 0 Then dTotalTradeValue -= CDbl(DT(i)("NetProceed")) / CDbl(DT(i)("ERate"))
             Next
             Return dTotalTradeValue
         Catch ex As Exception
