@@ -278,7 +278,7 @@ Partial Public Class UcRSReAllocation
             End If
 
             ' Every column in this list gets the pale yellow background whenever it is drawn.
-            If e.Column.FieldName = "ERate" Or e.Column.FieldName = "AlloPrice" Or e.Column.FieldName = "Quantity" Or e.Column.FieldName = "Remark" Or e.Column.FieldName = "BrokerageFee" Or e.Column.FieldName = "ClearingFee" Or e.Column.FieldName = "StampDuty" Or e.Column.FieldName = "OtherFee" Or e.Column.FieldName = "VAT" Or e.Column.FieldName = "VATF" Or e.Column.FieldName = "SalesTax" Or e.Column.FieldName = "TransactionLevy" Or e.Column.FieldName = "FXNetProceed" Then
+            If e.Column.FieldName = "ERate" Or e.Column.FieldName = "AlloPrice" Or e.Column.FieldName = "Remark" Or e.Column.FieldName = "BrokerageFee" Or e.Column.FieldName = "ClearingFee" Or e.Column.FieldName = "StampDuty" Or e.Column.FieldName = "OtherFee" Or e.Column.FieldName = "VAT" Or e.Column.FieldName = "VATF" Or e.Column.FieldName = "SalesTax" Or e.Column.FieldName = "TransactionLevy" Or e.Column.FieldName = "FXNetProceed" Then
                 e.Appearance.BackColor = Color.LightGoldenrodYellow
             End If
         Catch ex As Exception
