@@ -42,14 +42,16 @@ Partial Public Class UcRSReAllocation
                 If DT(e.RowHandle).Item("ERate").ToString = "" Then DT(e.RowHandle).Item("ERate") = 0
 
                 If bPoolFundAllocation = True Then
-                    ' Rates of 1 or more multiply and rates below 1 divide, so both quote forms
-                    ' give the same result. For example, NetProceed 1000 at ERate 4 gives 4000,
-                    ' and at ERate 0.25 gives 1000 / 0.25 = 4000. The result is rounded to the
-                    ' fund currency of qFundCode.
+                    ' Rates of 1 or more multiply and other rates above zero divide, so both quote
+                    ' forms give the same result. For example, NetProceed 1000 at ERate 4 gives
+                    ' 4000, and at ERate 0.25 gives 1000 / 0.25 = 4000; a zero rate gives 0. The
+                    ' result is rounded to the fund currency of qFundCode.
                     If DT(e.RowHandle).Item("ERate") >= 1 Then
                         DT(e.RowHandle).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") * DT(e.RowHandle).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))
-                    Else
+                    ElseIf DT(e.RowHandle).Item("ERate") <> 0 Then
                         DT(e.RowHandle).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") / DT(e.RowHandle).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))
+                    Else
+                        DT(e.RowHandle).Item("WSSettledValue") = 0
                     End If
                 Else
                     ' Outside pool-fund allocation, settlement mode 0 forces the settled value to
@@ -59,8 +61,10 @@ Partial Public Class UcRSReAllocation
                     Else
                         If DT(e.RowHandle).Item("ERate") >= 1 Then
                             DT(e.RowHandle).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") * DT(e.RowHandle).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))
-                        Else
+                        ElseIf DT(e.RowHandle).Item("ERate") <> 0 Then
                             DT(e.RowHandle).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(e.RowHandle).Item("NetProceed") / DT(e.RowHandle).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(e.RowHandle).Item("qFundCode")))
+                        Else
+                            DT(e.RowHandle).Item("WSSettledValue") = 0
                         End If
                     End If
                 End If

@@ -108,12 +108,15 @@ Partial Public Class UcRSReAllocation
 
 
                 If bPoolFundAllocation Then
-                    ' A rate of 1 or more is multiplied, and a rate below 1 is divided into the
-                    ' net proceeds. Either way the result is rounded in the fund's currency.
+                    ' A rate of 1 or more is multiplied, and a non-zero rate below 1 is divided into
+                    ' the net proceeds; a zero rate gives 0. The result is rounded in the fund's
+                    ' currency.
                     If DT(i_Row).Item("ERate") >= 1 Then
                         DT(i_Row).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(i_Row).Item("NetProceed") * DT(i_Row).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(i_Row).Item("qFundCode")))
-                    Else
+                    ElseIf DT(i_Row).Item("ERate") <> 0 Then
                         DT(i_Row).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(i_Row).Item("NetProceed") / DT(i_Row).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(i_Row).Item("qFundCode")))
+                    Else
+                        DT(i_Row).Item("WSSettledValue") = 0
                     End If
 
                 Else
@@ -124,8 +127,10 @@ Partial Public Class UcRSReAllocation
                     Else
                         If DT(i_Row).Item("ERate") >= 1 Then
                             DT(i_Row).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(i_Row).Item("NetProceed") * DT(i_Row).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(i_Row).Item("qFundCode")))
-                        Else
+                        ElseIf DT(i_Row).Item("ERate") <> 0 Then
                             DT(i_Row).Item("WSSettledValue") = FendarenServices.UtilityService.CurrencyRound(DT(i_Row).Item("NetProceed") / DT(i_Row).Item("ERate"), FendarenServices.UtilityService.GetFundCurrency(DT(i_Row).Item("qFundCode")))
+                        Else
+                            DT(i_Row).Item("WSSettledValue") = 0
                         End If
                     End If
 
