@@ -10,6 +10,7 @@ Partial Public Class UcRSReAllocation
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     Private Sub BtnPrint_Click(sender As Object, e As EventArgs) Handles BtnPrint.Click
+        Dim xlsObject As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim dblTotalQty As Double = 0
             ' The sum covers every row. Rows with zero quantity add nothing here and are left off
@@ -30,7 +31,6 @@ Partial Public Class UcRSReAllocation
 
             Dim iRowFill As Integer
             Dim strReport As String
-            Dim xlsObject As Microsoft.Office.Interop.Excel.Application
 
 
             strReport = FendarenServices.UtilityService.GetCompanySetting("CrystalReportPath") & "Radar_Stock_Allocation_Instruction.xls"
@@ -58,7 +58,7 @@ Partial Public Class UcRSReAllocation
             xlsObject.Range("G5").Value = LblSecName.Text
             xlsObject.Range("I5").Value = CmbStock.Text
             ' GetStockDetails must return at least one row. Otherwise the exception goes to the
-            ' policy handler and Excel stays hidden.
+            ' policy handler and the hidden Excel is closed.
             xlsObject.Range("G6").Value = dtStock(0)("qIssuerCode")
             xlsObject.Range("I6").Value = dtStock(0)("qIssuerGrpCode")
             xlsObject.Range("G7").Value = dtStock(0)("SectorName")
@@ -104,6 +104,12 @@ Partial Public Class UcRSReAllocation
             xlsObject.Visible = True
             xlsObject.WindowState = Microsoft.Office.Interop.Excel.XlWindowState.xlMaximized
         Catch ex As Exception
+            If xlsObject IsNot Nothing AndAlso Not xlsObject.Visible Then
+                xlsObject.DisplayAlerts = False
+                xlsObject.Quit()
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsObject)
+                xlsObject = Nothing
+            End If
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -209,9 +215,9 @@ Partial Public Class UcRSReAllocation
                 Dim FormLimitDetails As New FormLimitDetails
                 ' Any value other than "Buy" is sent as "S".
                 Dim strBuySell As String = IIf(m_sBuySell = "Buy", "B", "S")
-                ' FocusedRowHandle indexes DT directly. The fund matches only while the grid shows
-                ' DT's rows in the same order.
-                FormLimitDetails.Set_Parameters(DT(GridView.FocusedRowHandle)("qFundCode").ToString, CmbStock.EditValue.ToString, strBuySell, "O", FendarenServices.RadarStockService.GetSettlementLength(CmbStock.EditValue.ToString), 1, TxtFinalPrice.EditValue)
+                ' The focused row is read through the view, so the fund matches after sorting or
+                ' filtering.
+                FormLimitDetails.Set_Parameters(GridView.GetDataRow(GridView.FocusedRowHandle)("qFundCode").ToString, CmbStock.EditValue.ToString, strBuySell, "O", FendarenServices.RadarStockService.GetSettlementLength(CmbStock.EditValue.ToString), 1, TxtFinalPrice.EditValue)
                 FormLimitDetails.ShowDialog()
             End If
         Catch ex As Exception
