@@ -472,7 +472,7 @@ Public Class UcRUPACMain
             ' Adding rows
             Dim iRowCount As Integer = gvACPricingMain.RowCount
 
-            For i As Integer = 0 To iRowCount - 2
+            For i As Integer = 0 To iRowCount - 1
                 For j As Integer = 0 To iColCount - 1
                     ' Data starts on row 2 because row 1 holds the headers.
                     ExcelApp.Sheets(sWorkSheetName).Cells(i + 2, j + 1) = gvACPricingMain.GetRowCellValue(i, gvACPricingMain.Columns.Item(j)).ToString
