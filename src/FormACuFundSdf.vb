@@ -90,9 +90,8 @@ Public Class FormACuFundSdf
                 Case "CMBPOOLID"
 
                     Dim dtPoolID As New DataTable
-                    ' The pool list always uses the fixed pattern, so any typed key is ignored for
-                    ' pools.
-                    dtPoolID = FendarenServices.AssetClassPricingService.GetPoolID("%%")
+                    ' Typed text narrows the pool list.
+                    dtPoolID = FendarenServices.AssetClassPricingService.GetPoolID("%" & v_sKey & "%")
 
                     ' The pipe-separated lists pair up in order: qPoolID uses width 100 and
                     ' PoolIDName uses width 250.

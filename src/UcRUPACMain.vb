@@ -123,7 +123,7 @@ Public Class UcRUPACMain
             Select Case UCase(v_ObjCmb.Name)
                 Case "CMBPOOLID"
                     Dim dtPoolID As New DataTable
-                    dtPoolID = FendarenServices.AssetClassPricingService.GetPoolID("%%")
+                    dtPoolID = FendarenServices.AssetClassPricingService.GetPoolID("%" & v_sKey & "%")
                     ' The field names, captions and widths are pipe-separated and pair up by
                     ' position.
                     SetCMB(v_ObjCmb, dtPoolID, "qPoolID|PoolIDName", MYLanguage.Str_PoolID & "|" & MYLanguage.Str_PoolIDName, "100|250", ModNameLST.ColumnWith.VisibleColumn, ModNameLST.ColumnWith.UnvisibleColumn)
@@ -204,7 +204,7 @@ Public Class UcRUPACMain
             PvtGCInvPool.DataSource = DTInvPool
 
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, "PresentatioinPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try

@@ -16,6 +16,8 @@ Public Class UcRUPACStrategyInput
     Dim dtBizdate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Dim C_User As String = FendarenServiceRef.SecurityManager.CurrentUser.U_ID
     Dim sMesg As String = ""
+    Dim oLoadedPoolID As Object
+    Dim oLoadedDate As Object
 
     Private Sub ApplyUIText()
         lblPoolID.Text = MYLanguage.Lbl_PoolID
@@ -68,6 +70,8 @@ Public Class UcRUPACStrategyInput
         Try
             cmbPoolID.Text = ""
             dtpStrategyDate.DateTime = CDate(dtBizdate)
+            oLoadedPoolID = cmbPoolID.EditValue
+            oLoadedDate = dtpStrategyDate.EditValue
 
             gcFundStrategy.DataSource = Nothing
 
@@ -130,7 +134,7 @@ Public Class UcRUPACStrategyInput
                 SaveFundStrategy()
             End If
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, "PresentatioinPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -174,7 +178,7 @@ Public Class UcRUPACStrategyInput
                 Case "CMBPOOLID"
                     Dim DT_PoolID As New DataTable
 
-                    DT_PoolID = FendarenServiceRef.FendarenServices.AssetClassPricingService.GetPoolID("%%")
+                    DT_PoolID = FendarenServiceRef.FendarenServices.AssetClassPricingService.GetPoolID("%" & v_sKey & "%")
                     SetCMB(v_ObjCmb, DT_PoolID, "qPoolID|PoolIDName", MYLanguage.Str_PoolID & "|" & MYLanguage.Str_PoolIDName, "100|250", 0, 0)
             End Select
 
@@ -240,8 +244,10 @@ Public Class UcRUPACStrategyInput
             ' The header shows the pool group and date the grid was loaded for, which may differ
             ' from what the editors show now.
             grpFundStrategy.Text = MYLanguage.Hdr_InvestmentPools & ": " & cmbPoolID.Text & " - " & dtpStrategyDate.DateTime
+            oLoadedPoolID = cmbPoolID.EditValue
+            oLoadedDate = dtpStrategyDate.EditValue
         Catch ex As Exception
-            If ExceptionPolicy.HandleException(ex, "PresentatioinPolicy") Then
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
         End Try
@@ -253,6 +259,9 @@ Public Class UcRUPACStrategyInput
         Try
             ' The data source is the table the user edited, not a copy.
             DT = gcFundStrategy.DataSource
+            ' Saves under the pool group and date the grid was loaded for.
+            cmbPoolID.SetMyValue(oLoadedPoolID)
+            dtpStrategyDate.EditValue = oLoadedDate
             ' The class-level sMesg String is passed in and shown as the success message.
             If FendarenServiceRef.FendarenServices.AssetClassPricingService.UpdateFundStrategy(dtpStrategyDate.EditValue, DT, cmbPoolID.EditValue, sMesg) Then
                 MessageBox.Show(sMesg, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -438,7 +447,7 @@ Public Class UcRUPACStrategyInput
                     gcCol.Caption = MYLanguage.Str_Pool & " " & i & " (%)"
                     gcCol.FieldName = "Pool" & i
                     gcCol.Visible = True
-                    gcCol.VisibleIndex = i
+                    gcCol.VisibleIndex = i + 1
                     gcCol.DisplayFormat.FormatType = FormatType.Numeric
                     gcCol.DisplayFormat.FormatString = "#,##0.00;(#,##0.00);0.00"
                     ' For example, iPoolNo = 12 builds "+[Pool11]+[Pool12]", which is appended to
@@ -466,8 +475,9 @@ Public Class UcRUPACStrategyInput
     End Sub
 
     Private Sub btnChangeDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeDate.Click
-        Dim aFrmACChangeValDate As New FormACChangeValDate()
-        aFrmACChangeValDate.ShowDialog()
+        Using aFrmACChangeValDate As New FormACChangeValDate()
+            aFrmACChangeValDate.ShowDialog()
+        End Using
 
     End Sub
 
