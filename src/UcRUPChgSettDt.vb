@@ -216,9 +216,13 @@ Public Class UcRUPChgSettDt
             Dim dtChangeSetDt As New DataTable
             Dim dtFilter As New DataTable
             dtChangeSetDt = Me.grdChgSettDt.DataSource
-            ' Keeps only the ticked rows in the default view.
+            ' Keeps only the ticked rows in the default view, copied into a table of the same
+            ' type as the list's.
             dtChangeSetDt.DefaultView.RowFilter = "Select ='True'"
-            dtFilter = dtChangeSetDt.DefaultView.ToTable()
+            dtFilter = dtChangeSetDt.Clone()
+            For Each drv As DataRowView In dtChangeSetDt.DefaultView
+                dtFilter.ImportRow(drv.Row)
+            Next
             ' Converts the type index to a flag: 0 (Unsettled) gives False and 1 (Settled) gives
             ' True.
             Dim bSettled As Boolean = Me.cboType.SelectedIndex
@@ -226,7 +230,7 @@ Public Class UcRUPChgSettDt
             ' This is read even when bulk change is off. Initialize always sets it to the business
             ' date, so it is never empty here.
             Dim dtSettDate As Date = dtpBulkSettleDate.EditValue
-            If FendarenServices.UnitPricingService.UPChangeSettleDate(dtChangeSetDt, bSettled, bChecked, dtSettDate) Then
+            If FendarenServices.UnitPricingService.UPChangeSettleDate(dtFilter, bSettled, bChecked, dtSettDate) Then
                 MsgBox(MYLanguage.Str_SettlementDateUpdated, vbOKOnly, MYLanguage.Str_Done)
                 ' Resets only on success. If the service returns False, the list and the edits
                 ' stay as they are.
