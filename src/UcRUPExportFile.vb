@@ -11,7 +11,7 @@ Imports DevExpress.XtraEditors
 ''' </summary>
 Public Class UcRUPExportFile
 
-    Dim Excel2 As New Excel.Application
+    Dim Excel2 As Excel.Application
 
     Private sPath As String
     ''' <summary>
@@ -193,12 +193,13 @@ Public Class UcRUPExportFile
                         If lBefoWorkDay(sDate.AddDays(-2)) = 0 Then
                             'Friday is working day
                             dPrintDate = sDate.AddDays(-2)
+                            bDataExist = False
                             While dPrintDate <= sDate
                                 sTranDate = Format(dPrintDate, "dd/MM/yyyy")
-                                ' Each call adds to the price tables and overwrites bDataExist, so
-                                ' after the loop only the last day's result decides whether
-                                ' ExportFile writes.
-                                bDataExist = LoadData(sFile, dPrintDate)
+                                ' Each call adds to the price tables; bDataExist stays True once
+                                ' any day has rows, so ExportFile writes when at least one day
+                                ' loaded.
+                                bDataExist = bDataExist Or LoadData(sFile, dPrintDate)
                                 dPrintDate = dPrintDate.AddDays(1)
                             End While
                         Else
@@ -208,9 +209,10 @@ Public Class UcRUPExportFile
                             ' lBefoWorkDay(Saturday) is 1, so Monday - 1 - 2 lands on Friday and
                             ' four days are loaded.
                             dPrintDate = dPrintDate.AddDays(-2)
+                            bDataExist = False
                             While dPrintDate <= sDate
                                 sTranDate = Format(dPrintDate, "dd/MM/yyyy")
-                                bDataExist = LoadData(sFile, dPrintDate)
+                                bDataExist = bDataExist Or LoadData(sFile, dPrintDate)
                                 dPrintDate = dPrintDate.AddDays(1)
                             End While
                         End If
@@ -229,9 +231,10 @@ Public Class UcRUPExportFile
                             bDataExist = LoadData(sFile, sDate)
                         Else
                             dPrintDate = sDate.AddDays(-1 * lBefoWorkDay(sDate))
+                            bDataExist = False
                             While dPrintDate <= sDate
                                 sTranDate = Format(dPrintDate, "dd/MM/yyyy")
-                                bDataExist = LoadData(sFile, dPrintDate)
+                                bDataExist = bDataExist Or LoadData(sFile, dPrintDate)
                                 dPrintDate = dPrintDate.AddDays(1)
                             End While
                         End If
@@ -384,7 +387,7 @@ Public Class UcRUPExportFile
                                 slength = Len(dtUPricing(k)(m).ToString)
                                 dtUPricing(k)(m).ToString()
                                 If m = 3 Then
-                                    While slength <> 8
+                                    While slength < 8
                                         Fid.Write(" ")
                                         slength += 1
                                     End While
@@ -392,7 +395,7 @@ Public Class UcRUPExportFile
                                 Else
                                     If m = 0 Then
                                         Fid.Write(dtUPricing(k)(m).ToString)
-                                        While slength <> sLength2
+                                        While slength < sLength2
                                             Fid.Write(" ")
                                             slength += 1
                                         End While
@@ -546,6 +549,10 @@ Public Class UcRUPExportFile
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
+            dtUpricingForeign.Clear()
+            dtUPricing.Clear()
+            dtUCRCA.Clear()
+        Finally
             dtUpricingForeign.Clear()
             dtUPricing.Clear()
             dtUCRCA.Clear()
@@ -762,10 +769,9 @@ Public Class UcRUPExportFile
                 DayOfWeek = "Hol"
                 Exit Function
             End If
-            ' WeekdayName gives the current culture's name, and callers compare the first three
-            ' letters with "Mon", "Sat" and "Sun", so those checks only match under a culture with
-            ' English day names.
-            DayOfWeek = Strings.Left(WeekdayName(Weekday(v_dtDate, FirstDayOfWeek.Monday), False, FirstDayOfWeek.Monday), 3)
+            ' The abbreviated name comes from the invariant culture, since callers compare it
+            ' with "Mon", "Sat" and "Sun".
+            DayOfWeek = v_dtDate.ToString("ddd", CultureInfo.InvariantCulture)
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -1167,9 +1173,9 @@ Public Class UcRUPExportFile
                 DTPriceFeed.Clear()
                 dr = DTPriceFeed.NewRow()
                 Dim strpricedate As String = Format(Now(), "yyyy/MM/dd")
-                ' "hh" is the 12-hour clock. CInt then "000000" restores the leading zero, and the
+                ' "HH" is the 24-hour clock. CInt then "000000" restores the leading zero, and the
                 ' apostrophe makes Excel keep it as text: 09:05:07 gives "'090507".
-                Dim strtime As String = Format(Now(), "hhmmss")
+                Dim strtime As String = Format(Now(), "HHmmss")
 
                 dr(DTPriceFeed.Columns("BodyIndicator")) = "H"
                 dr(DTPriceFeed.Columns("SourceCode")) = "Price_feed.xlsx"
