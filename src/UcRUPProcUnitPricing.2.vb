@@ -209,16 +209,17 @@ Partial Public Class UcRUPProcUnitPricing
         Select Case cboPricingMode.SelectedIndex
             ' Multi-class modes use the grid's own row selection instead of the chkSelect column.
             Case 4, 5, 6, 7
-                ' Clearing bSelect makes the next SelectionChanged skip its toggle of the focused
-                ' row.
-                bSelect = False
+                ' Clearing bSelect before each row makes that row's SelectionChanged skip its
+                ' toggle of the focused row.
                 For i = 0 To gvMultiClass.RowCount - 1
+                    bSelect = False
                     If CheckAll.EditValue = True Then
                         gvMultiClass.SelectRow(i)
                     Else
                         gvMultiClass.UnselectRow(i)
                     End If
                 Next
+                bSelect = True
             ' Other modes mark rows through the chkSelect cell of BandedGridView1.
             Case Else
                 If CheckAll.EditValue = True Then
