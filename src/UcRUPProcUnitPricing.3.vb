@@ -73,6 +73,7 @@ Partial Public Class UcRUPProcUnitPricing
                     End If
 
                     Dim GridRow As Integer
+                    Dim GroupCount As Integer = 0
                     Dim selectedRows() As Integer = gvMultiClass.GetSelectedRows()
 
                     For S As Integer = 0 To selectedRows.Count - 1
@@ -81,6 +82,7 @@ Partial Public Class UcRUPProcUnitPricing
 
                         ' Only group rows are priced. A selected child row on its own is skipped.
                         If gvMultiClass.IsGroupRow(selectedRows(S)) Then
+                            GroupCount = GroupCount + 1
 
                             If cboPricingMode.SelectedIndex = 4 Or cboPricingMode.SelectedIndex = 5 Then
 
@@ -96,7 +98,7 @@ Partial Public Class UcRUPProcUnitPricing
                                         SFundCode = SFundCode + "," + gvMultiClass.GetRowCellValue(GridRow, "qFundCode").ToString()
                                     End If
 
-                                    If Trim(SValDate) = "" Then
+                                    If SFundCode.IndexOf(",") < 0 Then
 
                                         If Not IsDBNull(gvMultiClass.GetRowCellValue(GridRow, "qValDate")) Then
                                             SValDate = Format(gvMultiClass.GetRowCellValue(GridRow, "qValDate"), "d-MMM-yyyy")
@@ -106,6 +108,8 @@ Partial Public Class UcRUPProcUnitPricing
 
                                         If Not IsDBNull(gvMultiClass.GetRowCellValue(GridRow, "qValDate")) Then
                                             SValDate = SValDate + "," + Format(gvMultiClass.GetRowCellValue(GridRow, "qValDate"), "d-MMM-yyyy")
+                                        Else
+                                            SValDate = SValDate + ","
                                         End If
 
 
@@ -119,7 +123,7 @@ Partial Public Class UcRUPProcUnitPricing
                             ' whose UPMultiClassType equals BypassClass are sent. In modes 4 and 5
                             ' the first pass already listed every child, so the BypassClass
                             ' children are appended a second time at the end of both lists.
-                            If SValDate <> "" Or cboPricingMode.SelectedIndex = 6 Or cboPricingMode.SelectedIndex = 7 Then
+                            If SValDate.Replace(",", "") <> "" Or cboPricingMode.SelectedIndex = 6 Or cboPricingMode.SelectedIndex = 7 Then
                                 For j = 0 To gvMultiClass.GetChildRowCount(selectedRows(S)) - 1
 
                                     Dim childHandle As Integer = gvMultiClass.GetChildRowHandle(selectedRows(S), j)
@@ -137,7 +141,7 @@ Partial Public Class UcRUPProcUnitPricing
                                             SFundCode = SFundCode + "," + gvMultiClass.GetRowCellValue(GridRow, "qFundCode").ToString()
                                         End If
 
-                                        If Trim(SValDate) = "" Then
+                                        If SFundCode.IndexOf(",") < 0 Then
 
                                             If Not IsDBNull(gvMultiClass.GetRowCellValue(GridRow, "qValDate")) Then
                                                 SValDate = Format(gvMultiClass.GetRowCellValue(GridRow, "qValDate"), "d-MMM-yyyy")
@@ -147,6 +151,8 @@ Partial Public Class UcRUPProcUnitPricing
 
                                             If Not IsDBNull(gvMultiClass.GetRowCellValue(GridRow, "qValDate")) Then
                                                 SValDate = SValDate + "," + Format(gvMultiClass.GetRowCellValue(GridRow, "qValDate"), "d-MMM-yyyy")
+                                            Else
+                                                SValDate = SValDate + ","
                                             End If
 
 
@@ -160,9 +166,10 @@ Partial Public Class UcRUPProcUnitPricing
                             ' is repeated once per child in the group, and flg tells the service
                             ' to start a new record. Declining abandons this group and all
                             ' remaining ones.
-                            If SValDate = "" Then
+                            If SValDate.Replace(",", "") = "" Then
                                 If MsgBox("Are You sure Start New Unit Trust Record for " + SFundCode + " ?", vbYesNo + vbQuestion, "New Unit Trust Fund") = vbYes Then
                                     flg = True
+                                    SValDate = ""
                                     For j = 0 To gvMultiClass.GetChildRowCount(selectedRows(S)) - 1
 
                                         Dim childHandle As Integer = gvMultiClass.GetChildRowHandle(selectedRows(S), j)
@@ -202,6 +209,12 @@ Partial Public Class UcRUPProcUnitPricing
 
                         End If
                     Next
+
+                    If GroupCount = 0 Then
+                        MsgBox("No Fund Selected", vbInformation, "Please select Fund")
+                        ShowWaitForm(False)
+                        Exit Sub
+                    End If
 
                     UpdListMesg(ErrFundCode)
                     UpdListMesg(ErrMsg)
@@ -248,7 +261,7 @@ Partial Public Class UcRUPProcUnitPricing
 
                     ' Empty when no valuation date was collected. In that case one pricing date is
                     ' sent for the whole list, and flg asks the service to start a new record.
-                    If SValDate = "" Then
+                    If SValDate.Replace(",", "") = "" Then
 
                         If MsgBox("Are You sure Start New Unit Trust Record for " + SFundCode + " ?", vbYesNo + vbQuestion, "New Unit Trust Fund") = vbYes Then
 
@@ -354,7 +367,9 @@ Partial Public Class UcRUPProcUnitPricing
 
         Fund = CType(View.GetFocusedRowCellValue("qFundCode"), String)
         WDate = CType(View.GetFocusedRowCellValue("qValDate"), Date)
-        LastWDate = CType(View.GetFocusedRowCellValue("LastValDate"), Date)
+        If Not IsDBNull(View.GetFocusedRowCellValue("LastValDate")) Then
+            LastWDate = CType(View.GetFocusedRowCellValue("LastValDate"), Date)
+        End If
 
         Select Case cboPricingMode.SelectedIndex()
             Case 4, 5, 6, 7
@@ -542,6 +557,7 @@ Partial Public Class UcRUPProcUnitPricing
         Catch ex As Exception
             ' Messages containing "UNABLE TO GET" are shown as a stop notice. Anything else goes
             ' to the "PresentationPolicy" exception policy, which may ask for it to be rethrown.
+            ShowWaitForm(False)
             If ex.Message.ToUpper.Contains("UNABLE TO GET") Then
                 MessageBox.Show(ex.Message, MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
@@ -550,7 +566,6 @@ Partial Public Class UcRUPProcUnitPricing
                 End If
             End If
 
-            ShowWaitForm(False)
         End Try
 
 
@@ -564,7 +579,7 @@ Partial Public Class UcRUPProcUnitPricing
             xloBook.Workbooks.Open(Application.StartupPath + "\FendarenExcel\Unit Price CheckNewTB.xlsx")
             xloBook.Visible = True
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
 
 
