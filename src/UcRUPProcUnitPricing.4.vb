@@ -49,10 +49,10 @@ Partial Public Class UcRUPProcUnitPricing
                         Dim tmpDataRows As Integer
                         Dim tmpRowCount As Integer
 
-                        ' The first selected row handle above zero gives the reference date. If
+                        ' The first selected row handle of zero or above gives the reference date. If
                         ' none qualifies, tmpDataRows keeps its default of 0.
                         For tmpRowCount = 0 To SelectedRows.Count - 1
-                            If SelectedRows(tmpRowCount).ToString() > 0 Then
+                            If SelectedRows(tmpRowCount) >= 0 Then
                                 tmpDataRows = SelectedRows(tmpRowCount).ToString()
                                 Exit For
                             End If
@@ -83,14 +83,20 @@ Partial Public Class UcRUPProcUnitPricing
                             ' always added, so a later date reopens every closed fund or class
                             ' from that date onward.
                             If CDate(Format(dsFund.Rows(Row).Item("qValDate"), "dd-MMM-yyyy")) > CDate(tmpFundDate) And dsFund.Rows(Row).Item("CloseFlag") = "T" Then
-                                gvMultiClass.SelectRow(Row)
+                                gvMultiClass.SelectRow(gvMultiClass.GetRowHandle(dv.Table.Rows.IndexOf(dv(Row).Row)))
 
-                                FundCode = FundCode & ("," & dsFund.Rows(Row).Item("qFundCode").ToString())
-                                ' The service gets dates as d-MMM-yyyy, while comparisons parse
-                                ' the dd-MMM-yyyy text back with CDate.
-                                FundCode1 = FundCode1 & ("," & Format(dsFund.Rows(Row).Item("qValDate"), "d-MMM-yyyy"))
+                                If Trim(FundCode) = "" Then
+                                    FundCode = dsFund.Rows(Row).Item("qFundCode").ToString()
+                                    FundCode1 = Format(dsFund.Rows(Row).Item("qValDate"), "d-MMM-yyyy")
+                                    FundCodeDate = FundCode & " (" & Format(dsFund.Rows(Row).Item("qValDate"), "d-MMM-yyyy") & ")"
+                                Else
+                                    FundCode = FundCode & ("," & dsFund.Rows(Row).Item("qFundCode").ToString())
+                                    ' The service gets dates as d-MMM-yyyy, while comparisons parse
+                                    ' the dd-MMM-yyyy text back with CDate.
+                                    FundCode1 = FundCode1 & ("," & Format(dsFund.Rows(Row).Item("qValDate"), "d-MMM-yyyy"))
 
-                                FundCodeDate = FundCodeDate & Chr(13) + Chr(10) & dsFund.Rows(Row).Item("qFundCode").ToString() & " (" & Format(dsFund.Rows(Row).Item("qValDate"), "d-MMM-yyyy") & ")"
+                                    FundCodeDate = FundCodeDate & Chr(13) + Chr(10) & dsFund.Rows(Row).Item("qFundCode").ToString() & " (" & Format(dsFund.Rows(Row).Item("qValDate"), "d-MMM-yyyy") & ")"
+                                End If
 
                             ElseIf CDate(Format(dsFund.Rows(Row).Item("qValDate"), "dd-MMM-yyyy")) = CDate(tmpFundDate) And dsFund.Rows(Row).Item("CloseFlag") = "T" Then
                                 If Trim(FundCode) = "" Then
@@ -116,12 +122,13 @@ Partial Public Class UcRUPProcUnitPricing
                                 dsFund = TryCast(GridMain.DataSource, System.Data.DataTable)
 
                                 ' For a ticked row, this ticks every following closed row in the
-                                ' bound table. Because i is advanced here, the outer For resumes
+                                ' view. Because i is advanced here, the outer For resumes
                                 ' after the rows visited in this pass.
-                                While nextIndex < rowCount
+                                nextIndex = i + 1
+                                While nextIndex <= rowCount
                                     i = i + 1
-                                    If dsFund.Rows(i).Item("CloseFlag") = "T" Then
-                                        dsFund.Rows(i).Item("chkSelect") = True
+                                    If BandedGridView1.GetDataRow(i).Item("CloseFlag") = "T" Then
+                                        BandedGridView1.GetDataRow(i).Item("chkSelect") = True
                                     End If
                                     nextIndex = (i + 1)
                                 End While
@@ -164,6 +171,7 @@ Partial Public Class UcRUPProcUnitPricing
                 tmpReturnFund = mFormReOpenMultiFund.reload(tmpPricingMode, DateEditPricingDate.EditValue, ValDate)
                 ValDate = tmpReturnFund
                 mFormReOpenMultiFund.ShowDialog()
+                mFormReOpenMultiFund.Dispose()
                 Exit Sub
             End If
 
@@ -201,6 +209,7 @@ Partial Public Class UcRUPProcUnitPricing
             ' Each dialog opens for the pricing date chosen on this screen.
             Dim mFormInput As New FormUnitPricingUnitInput(DateEditPricingDate.DateTime)
             mFormInput.ShowDialog()
+            mFormInput.Dispose()
         Catch ex As Exception
             ' HandleException returns True when the "PresentationPolicy" policy asks for the
             ' exception to be rethrown.
@@ -214,6 +223,7 @@ Partial Public Class UcRUPProcUnitPricing
         Try
             Dim mFormPayment As New FormUnitPricingPayment(DateEditPricingDate.DateTime)
             mFormPayment.ShowDialog()
+            mFormPayment.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
@@ -225,6 +235,7 @@ Partial Public Class UcRUPProcUnitPricing
         Try
             Dim mFormFundIncDist As New FormUnitPricingFundIncomeDist(DateEditPricingDate.DateTime)
             mFormFundIncDist.ShowDialog()
+            mFormFundIncDist.Dispose()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
