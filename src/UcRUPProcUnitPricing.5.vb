@@ -82,7 +82,7 @@ Partial Public Class UcRUPProcUnitPricing
         Private Sub OnItemsChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.CollectionChangeEventArgs)
             Dim selectIndex As Integer
             Dim contentIndex As Integer
-            Dim box As ComboBoxEdit = TryCast(sender, ComboBoxEdit)
+            Dim box As ComboBoxEdit = Me.comboBox
             If Not box Is Nothing Then
                 selectIndex = box.Properties.Items.Count
                 If selectIndex = 0 Then
