@@ -64,7 +64,11 @@ Partial Public Class FormUnitPricingUnitInput
                 If sData <> "" Then
                     ShowWaitForm(False)
                     MessageBox.Show(sData, MYLanguage.Hdr_ValidateFundCode, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    CType(oWb, Excel._Workbook).Close(False)
                     oXL.Quit()
+                    releaseObject(oXL)
+                    releaseObject(oWb)
+                    releaseObject(oSheet)
                     Exit Sub
                 End If
 
@@ -98,7 +102,11 @@ Partial Public Class FormUnitPricingUnitInput
         Catch ex As Exception
 
             ' Excel is quit before rethrowing so the instance started above does not stay open.
+            If oWb IsNot Nothing Then CType(oWb, Excel._Workbook).Close(False)
             oXL.Quit()
+            releaseObject(oXL)
+            releaseObject(oWb)
+            releaseObject(oSheet)
             ShowWaitForm(False)
 
             Throw ex

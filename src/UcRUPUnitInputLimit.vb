@@ -56,7 +56,7 @@ Public Class UcRUPUnitInputLimit
                    "DollarCreated=isnull(limit.DollarCreated,0),DollarRedeem=isnull(limit.DollarRedeem,0),DollarReinvest=isnull(limit.DollarReinvest,0),DollarBonus=isnull(limit.DollarBonus,0)," +
                    "UnitsCreated=isnull(limit.UnitsCreated,0),UnitsReInvest=isnull(limit.UnitsReInvest,0),UnitsRedeem=isnull(limit.UnitsRedeem,0),UnitsBonus=isnull(limit.UnitsBonus,0),EqualCreditUnit=isnull(Limit.EqualCreditUnit,0),ContRedeemUnit=isnull(Limit.ContRedeemUnit,0),EqualCreditAmt=ISNULL(Limit.EqualCreditAmt,0),ContRedeemAmt=isnull(Limit.ContRedeemAmt,0)" +
                    " from BoAAAUPricingInputTrnLimit Limit left outer join BoAAAUPricingTrn A on a.qFundCode=limit.qFundCode and a.qValDate=limit.qValDate" +
-                   " where Limit.qValDate='" & dtValueDate.DateTime & "')T"
+                   " where Limit.qValDate='" & v_dtValDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "')T"
 
             dt = FendarenServices.CommonService.RunQuery(sSQL).Tables("Table")
 
@@ -111,7 +111,11 @@ Public Class UcRUPUnitInputLimit
                     ShowWaitForm(False)
                     MessageBox.Show(sErrMsg, MYLanguage.Hdr_ValidateFundCode, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+                    objBooks.Close(SaveChanges:=False)
                     objApp.Quit()
+                    releaseObject(objApp)
+                    releaseObject(objBooks)
+                    releaseObject(objSheet)
                     Exit Sub
                 Else
                     SetWaitFormText(MYLanguage.Str_UPInputLimit, MYLanguage.Str_UploadUPInputLimit)
@@ -141,7 +145,11 @@ Public Class UcRUPUnitInputLimit
             End If
             objApp.Quit()
         Catch ex As Exception
+            If objBooks IsNot Nothing Then objBooks.Close(SaveChanges:=False)
             objApp.Quit()
+            releaseObject(objApp)
+            releaseObject(objBooks)
+            releaseObject(objSheet)
             ShowWaitForm(False)
             Throw ex
         End Try
