@@ -11,9 +11,9 @@ Public Class UcRoleNotificationList
 #Region "New"
     Private Sub GridUC1__NewRecord() Handles GridUC1._NewRecord
         Try
-            Dim f As New FormNotificationRole
-
-            f.ShowDialog()
+            Using f As New FormNotificationRole
+                f.ShowDialog()
+            End Using
 
             FillGrid()
         Catch ex As FaultException
