@@ -125,7 +125,9 @@ Public Class UcUTFAccountView
             ' Binding the account table, which belongs to DS, lets the grid follow its relations
             ' to the detail levels.
             Me.GCAccListing.DataSource = DT
-            GCAccListing.LevelTree.Nodes.Add("BoAAAPositionMstHst", Me.GridViewAccountByFundHst)
+            If GCAccListing.LevelTree.Nodes("BoAAAPositionMstHst") Is Nothing Then
+                GCAccListing.LevelTree.Nodes.Add("BoAAAPositionMstHst", Me.GridViewAccountByFundHst)
+            End If
             Me.GridViewAccountByFundHst.ViewCaption = "Stock By Fund History"
             ' The grid is set up before the detail columns are formatted and fitted.
             GCAccListing.ForceInitialize()
@@ -153,7 +155,9 @@ Public Class UcUTFAccountView
             DS.Tables.Add(DT)
             DS.Relations.Add("Client", keyColumn, DTClientColumn)
 
-            GCAccListing.LevelTree.Nodes.Add("Client", Me.GridViewClientSdf)
+            If GCAccListing.LevelTree.Nodes("Client") Is Nothing Then
+                GCAccListing.LevelTree.Nodes.Add("Client", Me.GridViewClientSdf)
+            End If
             Me.GridViewClientSdf.ViewCaption = "Client Details"
             Me.GridViewClientSdf.OptionsBehavior.Editable = False
             GridViewClientSdf.BestFitColumns()
@@ -194,16 +198,19 @@ Public Class UcUTFAccountView
     Private Sub BtnExcel_Click(sender As Object, e As EventArgs) Handles BtnExcel.Click
         Try
             Dim objGVs = {GridViewAccountSdf, GridViewAccountByFundHst}
-            Dim ps As New DevExpress.XtraPrinting.PrintingSystemBase()
-            Dim cl = New DevExpress.XtraPrintingLinks.CompositeLinkBase()
-            cl.PrintingSystemBase = ps
-            Dim dlgdb As New SaveFileDialog()
-            dlgdb.Filter = "Excel SpreadSheet (*.xls)|*.xls"
-            dlgdb.ShowDialog()
-            ' A cancelled dialog leaves FileName empty, so nothing is written.
-            If Not dlgdb.FileName = "" Then
-                GCAccListing.ExportToXls(dlgdb.FileName)
-            End If
+            Using ps As New DevExpress.XtraPrinting.PrintingSystemBase()
+                Using cl As New DevExpress.XtraPrintingLinks.CompositeLinkBase()
+                    cl.PrintingSystemBase = ps
+                    Using dlgdb As New SaveFileDialog()
+                        dlgdb.Filter = "Excel SpreadSheet (*.xls)|*.xls"
+                        dlgdb.ShowDialog()
+                        ' A cancelled dialog leaves FileName empty, so nothing is written.
+                        If Not dlgdb.FileName = "" Then
+                            GCAccListing.ExportToXls(dlgdb.FileName)
+                        End If
+                    End Using
+                End Using
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
