@@ -46,6 +46,7 @@ Public Class UcUTFAdHocProcess
         ' stay shown after switching type.
         cmbFundCode.Enabled = True
         cmbAgentCode.Enabled = True
+        cmbStockCode.Enabled = True
         cmbAgentTo.Enabled = False
         cmbAgentTo.Visible = False
         LblAgentTo.Visible = False
