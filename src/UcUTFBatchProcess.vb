@@ -165,7 +165,7 @@ Public Class UcUTFBatchProcess
             ' This throws if the service returns no row for the selected ID.
             drProcessGrp = DoUTFProcessGrp(0)
 
-            lblCycle.Text = FendarenServices.UtilityService.GetDesc("Description", "BoUTFProcessGrpSdf", "qUTFProcessGrpID", CmbUTFProcessGrp.EditValue, "")
+            lblCycle.Text = DoUTFProcessGrp(0).qCycle.ToString
             lblProcessDesc.Text = DoUTFProcessGrp(0).Description
             lblCurSeq.Text = DoUTFProcessGrp(0).CurSeq
             ' The current process text is looked up by sequence number only, not by group.
@@ -190,7 +190,7 @@ Public Class UcUTFBatchProcess
     'PARAMETER: 
     '--------------------------------------------------------------
     Private Sub LoadScripts(ByVal v_sRootID As String)
-        PBarCycle.Position = Math.Round(((Me.iCurSeq - 1) / -1) * 100, 0)
+        PBarCycle.Position = Math.Round(((Me.iCurSeq - 1) / Me.iLstSeqNo) * 100, 0)
         Me.sRootID = v_sRootID
         Me.DT = FendarenServices.RadarUTFService.GetProcessSequecebyRootScript(v_sRootID)
 
@@ -310,7 +310,7 @@ Public Class UcUTFBatchProcess
             ' the table order matching the grid's Sequence sort.
             view.MoveFirst()
 
-            For Each _row In GridSeq.DataSource
+            For Each _row In CType(GridSeq.DataSource, DataTable).Rows
                 Dim v_sMessage As String = ""
                 Dim v_sLogID As String = ""
                 Dim v_sRtnWarningScript As String = ""
@@ -371,6 +371,7 @@ Public Class UcUTFBatchProcess
             ' This is also reached after a failed script, so the user can run again.
             EnableControl(True)
         Catch ex As Exception
+            EnableControl(True)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
