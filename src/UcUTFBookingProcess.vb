@@ -188,6 +188,7 @@ Public Class UcUTFBookingProcess
             System.Windows.Forms.MessageBox.Show("Process Done.", "Booking Process Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
             LoadGrid()
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
             ' Reloading after a handled failure refreshes the counts and rows to the current
             ' state.
