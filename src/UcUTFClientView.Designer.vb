@@ -283,7 +283,7 @@ Partial Class UcUTFClientView
         Me.grdHolding.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.FundName, Me.Agent, Me.Units, Me.MarketValue, Me.StockCode, Me.gcStockName, Me.gcPriceCurr})
         Me.grdHolding.DetailHeight = 431
         Me.grdHolding.GridControl = Me.grpEnquiry
-        Me.grdHolding.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "NetSaleValue", Me.MarketValue, "#,##0.00;(#,##0.00);0.00")})
+        Me.grdHolding.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "TotalValue", Me.MarketValue, "#,##0.00;(#,##0.00);0.00")})
         Me.grdHolding.Name = "grdHolding"
         Me.grdHolding.OptionsSelection.EnableAppearanceFocusedCell = False
         Me.grdHolding.OptionsSelection.EnableAppearanceFocusedRow = False
