@@ -267,7 +267,9 @@ Public Class UcUTFClientView
             grpEnquiry.DataSource = ClientViewDtParent
             ' The level name must equal the relation name above, or the stock lines will not open
             ' under a fund.
-            grpEnquiry.LevelTree.Nodes.Add("BoAAAPositionMstHst", GrdStockListing)
+            If grpEnquiry.LevelTree.Nodes("BoAAAPositionMstHst") Is Nothing Then
+                grpEnquiry.LevelTree.Nodes.Add("BoAAAPositionMstHst", GrdStockListing)
+            End If
             GrdStockListing.ViewCaption = "Stock By Fund History"
             GrdStockListing.OptionsView.ShowGroupPanel = True
             ' Build the views now so BestFitColumns measures real data.
