@@ -225,17 +225,18 @@ Partial Public Class UcUTFEntry
             If Dt IsNot Nothing Then
                 Dt.DefaultView.RowFilter = "Remark = 'N'"
                 Dtv = Dt.DefaultView.ToTable()
+                Dt.DefaultView.RowFilter = ""
             End If
 
             Dim sStatus As String
 
             Dim DtEntry As New DataTable
 
-            gcOrderList.DataSource = Nothing
-
             ' The wildcards and the 1900 to 3000 range load every order. The enquiry filters are
             ' not applied here.
             DtEntry = FendarenServices.RadarUTFService.GetUTFEntryView(sAcc, sFundCode, "01-JAN-1900", "01-JAN-3000")
+
+            gcOrderList.DataSource = Nothing
 
             Dim Delete As New DataColumn("Delete", GetType(System.String))
             Delete.DefaultValue = "Delete"
