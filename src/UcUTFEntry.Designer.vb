@@ -319,7 +319,7 @@ Partial Class UcUTFEntry
         Me.gccNetProceed.Name = "gccNetProceed"
         Me.gccNetProceed.OptionsColumn.AllowEdit = False
         Me.gccNetProceed.OptionsColumn.ReadOnly = True
-        Me.gccNetProceed.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GrossProceed", "{0:n2}")})
+        Me.gccNetProceed.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "NetProceed", "{0:n2}")})
         Me.gccNetProceed.Width = 87
         '
         'gccUPFrChargeAmt
@@ -371,7 +371,7 @@ Partial Class UcUTFEntry
         Me.gccNetInvAmt.Name = "gccNetInvAmt"
         Me.gccNetInvAmt.OptionsColumn.AllowEdit = False
         Me.gccNetInvAmt.OptionsColumn.ReadOnly = True
-        Me.gccNetInvAmt.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "NetProceed", "{0:n2}")})
+        Me.gccNetInvAmt.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "NetInvAmt", "{0:n2}")})
         Me.gccNetInvAmt.Visible = True
         Me.gccNetInvAmt.VisibleIndex = 22
         Me.gccNetInvAmt.Width = 87
