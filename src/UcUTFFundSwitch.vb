@@ -185,6 +185,8 @@ Public Class UcUTFFundSwitch
             ' A new editor is built on every load, and the handler is attached to that instance.
             ' Buttons(0) is the item's starting button, which becomes Edit. The click handler
             ' tells Edit from Cancel by caption.
+            RemoveHandler _RIButton.ButtonClick, AddressOf RBtnEdit_ButtonClick
+            GridControlFundSwitch.RepositoryItems.Remove(_RIButton)
             _RIButton = New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
             CancelButton.Width = 50
             CancelButton.Caption = "Cancel"
@@ -215,10 +217,10 @@ Public Class UcUTFFundSwitch
         Dim v_rData As FendarenServiceRef.RS_RadarUTF.DsProUTFFo.pFoUTFSwitchTrnRow
         Dim v_lsROWLIST As New List(Of DataRow)
 
-        sSwitchGrpID = GridViewFundSwitch.GetFocusedRowCellValue(gccUTFGrpID)
+        Dim v_sGrpID As String = GridViewFundSwitch.GetFocusedRowCellValue(gccUTFGrpID)
         'Get the Switch Group
         For Each dr As DataRow In v_tblData.Rows
-            If dr("qUTFGroupID").ToString = sSwitchGrpID Then
+            If dr("qUTFGroupID").ToString = v_sGrpID Then
                 v_lsROWLIST.Add(dr)
             End If
         Next
@@ -256,6 +258,7 @@ Public Class UcUTFFundSwitch
                     MsgBox("Breach Transaction! Unable to Edit|Cancel! Please Reject at Transaction Approval Screen.")
                     Exit Sub
                 End If
+                sSwitchGrpID = v_sGrpID
                 For Each dr As DataRow In v_lsROWLIST
                     If dr("qTrnCode") = "UO" Then
                         CmbFundCode.SetMyValue(dr("qFundCode"))
@@ -297,7 +300,7 @@ Public Class UcUTFFundSwitch
                 ' the user and the time.
                 If MsgBox("Do you wish to cancel this Switch Transaction?", MsgBoxStyle.OkCancel, "Cancel Switch") = MsgBoxResult.Ok Then
                     Dim v_dtData As New FendarenServiceRef.RS_RadarUTF.DsProUTFFo.FoUTFPositionTrnDataTable
-                    v_dtData = FendarenServiceRef.FendarenServices.RadarUTFService.GetFOUTFTrnByGrpID(sSwitchGrpID)
+                    v_dtData = FendarenServiceRef.FendarenServices.RadarUTFService.GetFOUTFTrnByGrpID(v_sGrpID)
                     For Each dtRow As FendarenServiceRef.RS_RadarUTF.DsProUTFFo.FoUTFPositionTrnRow In v_dtData
                         dtRow.Uploaded = "C"
                         dtRow.CancelBy = FendarenServiceRef.SecurityManager.CurrentUser.U_ID
@@ -543,7 +546,7 @@ Public Class UcUTFFundSwitch
                 DTFundSwitch.Rows.Add(v_Row)
 
                 v_Row = DTFundSwitch.NewRow
-                Dim v_sInCPCode As String = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qCPCode", "aaUTFSecurityPdf", "qUTFLink", cmbStockFrom.EditValue, "")
+                Dim v_sInCPCode As String = FendarenServiceRef.FendarenServices.UtilityService.GetDesc("qCPCode", "aaUTFSecurityPdf", "qUTFLink", CmbStockTo.EditValue, "")
                 v_Row("qUTFTrnID") = sSwitchInID
                 v_Row("qUTFGroupID") = sSwitchGrpID
                 v_Row("qTrnCode") = "UI"

@@ -161,6 +161,8 @@ Public Class UcUTFUnitTransfer
                 GCUnitTransfer.DataSource = dt
 
                 Dim btn As New DevExpress.XtraEditors.Controls.EditorButton
+                RemoveHandler _RIButton.ButtonClick, AddressOf RBtnEdit_ButtonClick
+                GCUnitTransfer.RepositoryItems.Remove(_RIButton)
                 _RIButton = New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
                 With btn
                     .Width = 50
