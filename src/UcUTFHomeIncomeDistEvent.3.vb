@@ -133,6 +133,7 @@ Partial Public Class UcUTFHomeIncomeDistEvent
             bCalc = True
 
         Catch ex As Exception
+            bCalc = True
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
