@@ -144,7 +144,7 @@ Partial Public Class UcUTFHomeIncomeDistEvent
             Dim ErrMsg As String = ""
 
             ' The buttons stay disabled for the whole run so generation cannot be started twice.
-            ' Both result branches re-enable them.
+            ' Both result branches re-enable them, and the Finally does so after an error too.
             ControlsEnable({btnGenerate, btnResetStatus, btnList}, False)
             If GenerateIncomeDist(ErrMsg) = True Then
 
@@ -175,6 +175,8 @@ Partial Public Class UcUTFHomeIncomeDistEvent
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
+        Finally
+            ControlsEnable({btnGenerate, btnResetStatus, btnList}, True)
         End Try
     End Sub
     Private Sub btnResetStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnResetStatus.Click
