@@ -255,6 +255,8 @@ Partial Public Class UcUTFHomeIncomeDistEvent
         End Try
     End Sub
 
+    Private dicDailyOriParts As New Dictionary(Of DataRow, Object())
+
     Private Sub btnDailyView_Click(sender As Object, e As EventArgs) Handles btnDailyView.Click
 
         Dim dtDailyIncomeDist As New RS_RadarUTF.DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable
@@ -271,10 +273,12 @@ Partial Public Class UcUTFHomeIncomeDistEvent
         dtDailyIncomeDist.Columns.Add(column2)
 
         'get all NetDistAmount into OriNetDistAmount ----> because NetDistAmount will be edited later, OriNetDistAmount for reference
+        dicDailyOriParts.Clear()
         For i = 0 To dtDailyIncomeDist.Rows.Count - 1
             ' The original net is copied before the table is bound. Later edits to NetDistAmount
             ' are always measured against this copy.
             dtDailyIncomeDist(i).Item("OriNetDistAmount") = dtDailyIncomeDist(i).Item("NetDistAmount")
+            dicDailyOriParts(dtDailyIncomeDist(i)) = New Object() {dtDailyIncomeDist(i).Item("DividendEqualization"), dtDailyIncomeDist(i).Item("TaxableIncome"), dtDailyIncomeDist(i).Item("NonTaxableInc"), dtDailyIncomeDist(i).Item("NonAllowableExp"), dtDailyIncomeDist(i).Item("LocalTaxation"), dtDailyIncomeDist(i).Item("ForeignTaxation"), dtDailyIncomeDist(i).Item("WTHTaxAmt")}
         Next
 
         gcDailyIncDist.DataSource = dtDailyIncomeDist
@@ -429,13 +433,17 @@ Partial Public Class UcUTFHomeIncomeDistEvent
                 ' midpoints away from zero. For example, original net 1000.00, new net 800.00 and
                 ' taxable income 500.00 gives 400.00. Rounding each part separately means the
                 ' parts may not add up exactly to the new net.
-                divEqT = Math.Round(((gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyDivEqual) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
-                taxI = Math.Round(((gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyTaxableIncome) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
-                nonTaxI = Math.Round(((gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyNonTaxableInc) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
-                nonAllowableExp = Math.Round(((gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyNonAllowExp) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
-                localT = Math.Round(((gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyLocalTax) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
-                foreignT = Math.Round(((gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyForeignTax) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
-                wthtax = Math.Round(((gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyWTHTax) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
+                Dim oriParts As Object() = Nothing
+                If Not dicDailyOriParts.TryGetValue(gvDailyIncDist.GetDataRow(e.RowHandle), oriParts) Then
+                    oriParts = New Object() {gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyDivEqual), gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyTaxableIncome), gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyNonTaxableInc), gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyNonAllowExp), gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyLocalTax), gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyForeignTax), gvDailyIncDist.GetRowCellValue(e.RowHandle, gccDailyWTHTax)}
+                End If
+                divEqT = Math.Round(((oriParts(0) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
+                taxI = Math.Round(((oriParts(1) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
+                nonTaxI = Math.Round(((oriParts(2) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
+                nonAllowableExp = Math.Round(((oriParts(3) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
+                localT = Math.Round(((oriParts(4) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
+                foreignT = Math.Round(((oriParts(5) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
+                wthtax = Math.Round(((oriParts(6) * netAmtAfter) / netAmtOri), 2, MidpointRounding.AwayFromZero)
                 ' Only dividend equalisation and the income lines go into the total. Local,
                 ' foreign and withholding tax are scaled but not added.
                 totalDistribution = divEqT + taxI + nonTaxI - nonAllowableExp
