@@ -35,8 +35,9 @@ Public Class UcUTFHomeIncomeDistMethod
     End Sub
     Private Sub BtnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
         Try
-            Dim f As New FormUTFHomeIncomeDistMethod
-            f.ShowDialog()
+            Using f As New FormUTFHomeIncomeDistMethod
+                f.ShowDialog()
+            End Using
             ' Reloads after the dialog closes whatever the user chose, so any save shows in the
             ' list.
             LoadGrid()
@@ -46,12 +47,13 @@ Public Class UcUTFHomeIncomeDistMethod
     End Sub
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
         Try
-            Dim f As New FormUTFHomeIncomeDistMethod
-            Dim strFCode As String = CType(GridView1.GetFocusedRowCellValue("qFundCode"), String)
-            Dim strSCode As String = CType(GridView1.GetFocusedRowCellValue("qStockCode"), String)
+            Using f As New FormUTFHomeIncomeDistMethod
+                Dim strFCode As String = CType(GridView1.GetFocusedRowCellValue("qFundCode"), String)
+                Dim strSCode As String = CType(GridView1.GetFocusedRowCellValue("qStockCode"), String)
 
-            f.setCode(strFCode, strSCode)
-            f.ShowDialog()
+                f.setCode(strFCode, strSCode)
+                f.ShowDialog()
+            End Using
             LoadGrid()
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then Throw
@@ -74,11 +76,12 @@ Public Class UcUTFHomeIncomeDistMethod
         Try
             ' A negative row handle means no data row is focused, so there is nothing to open.
             If GridView1.FocusedRowHandle > -1 Then
-                Dim f As New FormUTFHomeIncomeDistMethod
-                Dim strFCode As String = CType(GridView1.GetFocusedRowCellValue("qFundCode"), String)
-                Dim strSCode As String = CType(GridView1.GetFocusedRowCellValue("qStockCode"), String)
-                f.setCode(strFCode, strSCode)
-                f.ShowDialog()
+                Using f As New FormUTFHomeIncomeDistMethod
+                    Dim strFCode As String = CType(GridView1.GetFocusedRowCellValue("qFundCode"), String)
+                    Dim strSCode As String = CType(GridView1.GetFocusedRowCellValue("qStockCode"), String)
+                    f.setCode(strFCode, strSCode)
+                    f.ShowDialog()
+                End Using
                 LoadGrid()
             End If
         Catch ex As Exception
