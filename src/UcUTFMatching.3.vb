@@ -25,6 +25,7 @@ Partial Public Class UcUTFMatching
             ElseIf CmbTranMode.SelectedIndex = 1 Then
                 cmbTrnCode.Properties.Items.Add("Switch In")
                 cmbTrnCode.Properties.Items.Add("Switch Out")
+                cmbTrnCode_UI.Properties.Items.Clear()
                 cmbTrnCode_UI.Properties.Items.Add("Switch In")
                 cmbTrnCode_UI.Properties.Items.Add("Switch Out")
                 cmbTrnCode.SelectedIndex = 1
