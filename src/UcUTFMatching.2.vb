@@ -219,7 +219,7 @@ Partial Public Class UcUTFMatching
             End If
             ' Commits pending grid edits, so the rows copied below carry the edited values.
             DT.AcceptChanges()
-            DT = Grid_Data.DataSource
+            If Grid_Data.DataSource IsNot Nothing Then DT = Grid_Data.DataSource
             Dim dtData As New RS_RadarUTF.DsProUTFFo.spUTFMatchingProcessDataTable
             Dim drData As RS_RadarUTF.DsProUTFFo.spUTFMatchingProcessRow
 

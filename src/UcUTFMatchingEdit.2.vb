@@ -208,7 +208,7 @@ Partial Public Class UcUTFMatchingEdit
             DT.AcceptChanges()
             ' Rebind DT to the grid's source so the rows copied below carry any edits made in the
             ' grid.
-            DT = CType(Grid_Data.DataSource, RS_RadarUTF.DsProUTFFo.spUTFMatchingProcessEditDataTable)
+            If Grid_Data.DataSource IsNot Nothing Then DT = CType(Grid_Data.DataSource, RS_RadarUTF.DsProUTFFo.spUTFMatchingProcessEditDataTable)
             Dim dtSelected As New RS_RadarUTF.DsProUTFFo.spUTFMatchingProcessEditDataTable
             Dim myRow As RS_RadarUTF.DsProUTFFo.spUTFMatchingProcessEditRow
             Dim nSelected = GridView.GetSelectedRows
