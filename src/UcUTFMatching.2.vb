@@ -359,6 +359,7 @@ Partial Public Class UcUTFMatching
             rows.ShowDialog()
 
             rows.GetUTFFoOrderID(sUTFOrderID, sStockCode, sTrnGrp, sSelCPCode, dtValueDate, sStockName, bMatchSwitchPair, sStockCode_UI, sTrnGrp_UI, dtValueDate_UI, sStockName_UI)
+            rows.Dispose()
 
             ' An empty or Nothing order id means the listing closed without a pick. The dates go
             ' back to the business date and nothing loads.

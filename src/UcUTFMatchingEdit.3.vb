@@ -27,6 +27,7 @@ Partial Public Class UcUTFMatchingEdit
                 Dim FrmSearch As New FormUTFFoTrnListing("F", cmbCPCode.EditValue, cmbAccountType.EditValue, CmbTranMode.EditValue)
                 FrmSearch.ShowDialog()
                 FrmSearch.GetUTFFoOrderID(sUTFOrderID, sStockCode, sTrnGrp, sSelCPCode, dtValueDate, sStockName, False, "", "", Date.MinValue, "")
+                FrmSearch.Dispose()
                 ' A "%%" counterparty is replaced by the counterparty of the chosen order.
                 If cmbCPCode.EditValue = "%%" Then cmbCPCode.SetMyValue(sSelCPCode)
                 cmbTrnCode.Text = sTrnGrp
@@ -330,15 +331,15 @@ Partial Public Class UcUTFMatchingEdit
                     ' The CompanyTrn row takes the remainder: entered total minus the sum of all
                     ' other rows. Example: total units 1000 with other rows summing to 940 leaves
                     ' 60. Nothing changes when no CompanyTrn row exists.
-                    sumETR.TranUnit = calcSumUnits.Value - DT.Compute("Sum(TranUnit)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.GrossProceed = calcSumGrossProceed.Value - DT.Compute("Sum(GrossProceed)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.NetInvAmt = calcSumNetInvAmt.Value - DT.Compute("Sum(NetInvAmt)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.ServiceFee = calcSumServiceFee.Value - DT.Compute("Sum(ServiceFee)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.BankCharges = calcSumBankCharges.Value - DT.Compute("Sum(BankCharges)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.UpfrontCharge = calcSumUpfrontCharge.Value - DT.Compute("Sum(UpfrontCharge)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.UpfrontRebate = calcSumUpfrontRebate.Value - DT.Compute("Sum(UpfrontRebate)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.CpgUpFrAmt = calcSumCpgUpFrAmt.Value - DT.Compute("Sum(CpgUpFrAmt)", "qUTFTrnID <> 'CompanyTrn'")
-                    sumETR.GSTAmount = calcSumGSTAmount.Value - DT.Compute("Sum(GSTAmount)", "qUTFTrnID <> 'CompanyTrn'")
+                    sumETR.TranUnit = calcSumUnits.Value - SumOtherRows("TranUnit")
+                    sumETR.GrossProceed = calcSumGrossProceed.Value - SumOtherRows("GrossProceed")
+                    sumETR.NetInvAmt = calcSumNetInvAmt.Value - SumOtherRows("NetInvAmt")
+                    sumETR.ServiceFee = calcSumServiceFee.Value - SumOtherRows("ServiceFee")
+                    sumETR.BankCharges = calcSumBankCharges.Value - SumOtherRows("BankCharges")
+                    sumETR.UpfrontCharge = calcSumUpfrontCharge.Value - SumOtherRows("UpfrontCharge")
+                    sumETR.UpfrontRebate = calcSumUpfrontRebate.Value - SumOtherRows("UpfrontRebate")
+                    sumETR.CpgUpFrAmt = calcSumCpgUpFrAmt.Value - SumOtherRows("CpgUpFrAmt")
+                    sumETR.GSTAmount = calcSumGSTAmount.Value - SumOtherRows("GSTAmount")
                 End If
             End If
         Catch ex As Exception
@@ -347,6 +348,12 @@ Partial Public Class UcUTFMatchingEdit
             End If
         End Try
     End Sub
+
+    Private Function SumOtherRows(ByVal sColumn As String) As Object
+        Dim oSum As Object = DT.Compute("Sum(" & sColumn & ")", "qUTFTrnID <> 'CompanyTrn'")
+        If IsDBNull(oSum) Then Return 0
+        Return oSum
+    End Function
 
     ''' <summary>
     ''' This handles both stock and value date changes. Through dtpSettleDate it can also rebuild
