@@ -329,9 +329,10 @@ Partial Public Class UcUTFMatchingNew
 
                 txtOrderID.Text = ""
 
-                Dim gf_UTFFoTrnListing As New FormUTFFoTrnListing("A", cmbCPCode.EditValue, cmbAccountType.EditValue, CmbTranMode.EditValue)
-                gf_UTFFoTrnListing.ShowDialog()
-                gf_UTFFoTrnListing.GetUTFFoOrderID(sUTFOrderID, sStockCode, sTrnGrp, sSelCPCode, dtValueDate, sStockName, False, "", "", DateTime.MinValue, "")
+                Using gf_UTFFoTrnListing As New FormUTFFoTrnListing("A", cmbCPCode.EditValue, cmbAccountType.EditValue, CmbTranMode.EditValue)
+                    gf_UTFFoTrnListing.ShowDialog()
+                    gf_UTFFoTrnListing.GetUTFFoOrderID(sUTFOrderID, sStockCode, sTrnGrp, sSelCPCode, dtValueDate, sStockName, False, "", "", DateTime.MinValue, "")
+                End Using
 
                 ' "%%" is the "ALL" entry. Once an order is picked, the combo is narrowed to that
                 ' order's counterparty.
