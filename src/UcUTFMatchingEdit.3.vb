@@ -323,6 +323,8 @@ Partial Public Class UcUTFMatchingEdit
                 ' are re-spread each time.
                 Dim sCtrlName As String = sender.name
 
+                ' A filter change unbinds the grid; there is then nothing to re-spread.
+                If Grid_Data.DataSource Is Nothing Then Exit Sub
                 DT = Grid_Data.DataSource
                 Dim sumETR As spUTFMatchingProcessEditRow
                 sumETR = DT.FindByqUTFTrnID("CompanyTrn")

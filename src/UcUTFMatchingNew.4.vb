@@ -359,6 +359,9 @@ Partial Public Class UcUTFMatchingNew
         Dim sFirstRowGuID As String = ""
         Dim SortItem As String = ""
 
+        ' A filter change unbinds the grid; there is then nothing to rebalance and DT keeps its
+        ' table.
+        If Grid_Data.DataSource Is Nothing Then Exit Sub
         DT = Grid_Data.DataSource
         If DT.Rows.Count > 0 Then
 
