@@ -278,8 +278,9 @@ Partial Public Class FormOnePortFolioMain
 
     Private Sub BtnRPStrategyWizard_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnRPStrategyWizard.ItemClick
         Try
-            Dim frmStrategyList As FormStrategyList = New FormStrategyList
-            My.Forms.FormStrategyList.ShowDialog()
+            Using frmStrategyList As FormStrategyList = New FormStrategyList
+                frmStrategyList.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw

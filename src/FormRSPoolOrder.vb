@@ -126,9 +126,9 @@ Public Class FormRSPoolOrder
 
     Private Sub BtnStrategy_Click(sender As Object, e As EventArgs) Handles BtnStrategy.Click
         Try
-            Dim frmStrategy As New FormStrategyList
-
-            FormStrategyList.ShowDialog()
+            Using frmStrategy As New FormStrategyList
+                frmStrategy.ShowDialog()
+            End Using
 
             FillGrid()
         Catch ex As Exception

@@ -10,8 +10,9 @@ Public Class UcUTFModelPortfolioMain
 
     Private Sub BtnManageModelPortfolio_Click(sender As Object, e As EventArgs) Handles BtnManageModelPortfolio.Click
         Try
-            Dim Frm = New FormStrategyList
-            FormStrategyList.ShowDialog()
+            Using Frm As New FormStrategyList
+                Frm.ShowDialog()
+            End Using
             FillGrid()
         Catch ex As Exception
             ' A True result means the policy asks for a rethrow; a bare Throw keeps the original
@@ -66,9 +67,10 @@ Public Class UcUTFModelPortfolioMain
             ModelCode = GvOrderSummary.GetRowCellDisplayText(GvOrderSummary.FocusedRowHandle, GvOrderSummary.Columns(0).FieldName)
             ModelName = GvOrderSummary.GetRowCellDisplayText(GvOrderSummary.FocusedRowHandle, GvOrderSummary.Columns(1).FieldName)
 
-            Dim f As New FormUTFMPFundList
-            f.preSet(ModelCode, ModelName)
-            f.ShowDialog()
+            Using f As New FormUTFMPFundList
+                f.preSet(ModelCode, ModelName)
+                f.ShowDialog()
+            End Using
 
             ' ShowDialog blocks until the fund list closes, so this reload picks up any changes
             ' made there.
