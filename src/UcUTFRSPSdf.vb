@@ -152,11 +152,10 @@ Public Class UcUTFRSPSdf
 
     Private Function ReadIMERExcelSheet(xlApp As Excel.Application, objSheet As Excel.Worksheet) As DataTable
         Dim dt As DataTable = CreateIMERDataTable()
-        ' CountA counts every non-empty cell in column H, including the headers. It equals the
-        ' last row only when rows 1-2 both have an H value and data rows have no H gaps. With 2
-        ' headers and 10 data rows the count is 12, so the range read is A3:M12.
-        Dim lastRow As Integer = xlApp.WorksheetFunction.CountA(objSheet.Columns("H:H"))
-        ' With fewer than 3 filled H cells there are no data rows, and the caller reports "No
+        ' The last row is taken from the sheet's used range, so empty cells in any column do not
+        ' shorten it. With 2 headers and 10 data rows it is 12, so the range read is A3:M12.
+        Dim lastRow As Integer = objSheet.UsedRange.Row + objSheet.UsedRange.Rows.Count - 1
+        ' When the used range ends before row 3 there are no data rows, and the caller reports "No
         ' valid records".
         If lastRow < 3 Then Return dt
         ' Value2 gives a 1-based array and returns dates as serial numbers rather than Date, so
