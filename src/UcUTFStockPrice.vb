@@ -509,8 +509,8 @@ Public Class UcUTFStockPrice
             ' A cancelled dialog leaves FileName empty, so nothing is written.
             If Not sfdSave.FileName = "" Then
                 gcFundPrice.ExportToXls(sfdSave.FileName)
+                MessageBox.Show("Done!", "Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            MessageBox.Show("Done!", "Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -621,7 +621,7 @@ Public Class UcUTFStockPrice
                     End If
                     '
                     If Not IsDate(xlApp.Range("B" & iRec).Value) Then
-                        MessageBox.Show("Invalid Date at Row " & iRec.ToString & " - " & xlApp.Range("B" & iRec).Value.ToString, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show("Invalid Date at Row " & iRec.ToString & " - " & xlApp.Range("B" & iRec).Value, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         bValid = False
                         Exit For
                     End If
@@ -726,6 +726,8 @@ Public Class UcUTFStockPrice
 
                 xlApp.Workbooks.Close()
                 xlApp.Quit()
+                ' Cleared, so the handler below does not repeat a cleanup already done.
+                xlApp = Nothing
 
                 ' Quit alone does not end Excel while COM wrappers are still alive. Collecting and
                 ' waiting for finalizers releases them before the process is killed below.
@@ -741,9 +743,10 @@ Public Class UcUTFStockPrice
             End If
 
         Catch ex As Exception
-            ' The cleanup here repeats the normal path, and runs only when the policy asks for a
-            ' rethrow.
-            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+            ' The cleanup here repeats the normal path, and runs whether or not the policy asks
+            ' for a rethrow.
+            Dim bRethrow As Boolean = ExceptionPolicy.HandleException(ex, "PresentationPolicy")
+            If xlApp IsNot Nothing Then
                 Dim mExcelAppHnd As New System.IntPtr(0)
                 mExcelAppHnd = New System.IntPtr(xlApp.Parent.Hwnd)
 
@@ -760,8 +763,8 @@ Public Class UcUTFStockPrice
 
                 Process.GetProcessById(num).Kill()
 
-                Throw
             End If
+            If bRethrow Then Throw
         End Try
     End Sub
 
