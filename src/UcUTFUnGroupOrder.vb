@@ -318,9 +318,9 @@ Public Class UcUTFUnGroupOrder
             SetWaitFormText("Validating & Processing", "UnGrouping selected UTF orders.")
 
             ' The old table's edits are accepted before DT is pointed at the grid's current
-            ' source.
+            ' source, when the grid has one.
             DT.AcceptChanges()
-            DT = Grid_Data.DataSource
+            If Grid_Data.DataSource IsNot Nothing Then DT = Grid_Data.DataSource
 
             Dim dt_Selected As New RS_RadarUTF.DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable
             dt_Selected = GetSelectedUTFOrders()

@@ -152,7 +152,7 @@ Public Class UcUTFGroupOrder
             SetWaitFormText("Validating & Processing", "Grouping selected UTF orders.")
 
             DT.AcceptChanges()
-            DT = Grid_Data.DataSource
+            If Grid_Data.DataSource IsNot Nothing Then DT = Grid_Data.DataSource
             Dim sErrMsg As String = ""
 
             Dim selectedUTFOrders As RS_RadarUTF.DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable = New RS_RadarUTF.DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable()
