@@ -235,7 +235,10 @@ Public Class UcUTFUnitTransfer
                 CmbAgentFrom.SetMyValue(GVUnitTransfer.GetFocusedRowCellValue("AgentFrom"))
                 CmbFundTo.SetMyValue(GVUnitTransfer.GetFocusedRowCellValue("FundTo"))
                 CmbAgentTo.SetMyValue(GVUnitTransfer.GetFocusedRowCellValue("AgentTo"))
-                dtpAccDate.DateTime = CDate(GVUnitTransfer.GetFocusedRowCellValue("TradeDate"))
+                Dim dtTrade As Date = CDate(GVUnitTransfer.GetFocusedRowCellValue("TradeDate"))
+                RemoveHandler dtpAccDate.EditValueChanged, AddressOf dtpAccDate_EditValueChanged
+                dtpAccDate.DateTime = dtTrade
+                AddHandler dtpAccDate.EditValueChanged, AddressOf dtpAccDate_EditValueChanged
                 dtpValueDate.DateTime = CDate(GVUnitTransfer.GetFocusedRowCellValue("ValueDate"))
                 ' Rounding is away from zero, not to even. At 0 places, 2.5 gives 3 here where
                 ' banker's rounding would give 2.
@@ -250,7 +253,7 @@ Public Class UcUTFUnitTransfer
 
                 Dim AvailUnitst As New RS_RadarUTF.DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable
                 ' Availability is taken as of the row's trade date, not today's business date.
-                AvailUnitst = FendarenServices.RadarUTFService.GetCurrentUnitsValueforRedemption(CDate(GVUnitTransfer.GetFocusedRowCellValue("TradeDate")), GVUnitTransfer.GetFocusedRowCellValue("StockCode"), GVUnitTransfer.GetFocusedRowCellValue("FundFrom"), " ", GVUnitTransfer.GetFocusedRowCellValue("AgentFrom"), g_CurrentCompanyID)
+                AvailUnitst = FendarenServices.RadarUTFService.GetCurrentUnitsValueforRedemption(CDate(GVUnitTransfer.GetFocusedRowCellValue("TradeDate")), GVUnitTransfer.GetFocusedRowCellValue("FundFrom"), GVUnitTransfer.GetFocusedRowCellValue("StockCode"), " ", GVUnitTransfer.GetFocusedRowCellValue("AgentFrom"), g_CurrentCompanyID)
 
                 'Delete Row After Edit
                 GVUnitTransfer.DeleteRow(GVUnitTransfer.FocusedRowHandle)
@@ -460,7 +463,7 @@ Public Class UcUTFUnitTransfer
 
                 Dim iUnitRound As Integer = FendarenServices.RadarUTFService.GetUnitRounding(CmbStockCode.Text)
                 Dim AvailUnitst As New RS_RadarUTF.DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable
-                AvailUnitst = FendarenServices.RadarUTFService.GetCurrentUnitsValueforRedemption(dtpAccDate.DateTime, CmbStockCode.Text, CmbFundFrom.Text, " ", CmbAgentFrom.Text, g_CurrentCompanyID)
+                AvailUnitst = FendarenServices.RadarUTFService.GetCurrentUnitsValueforRedemption(dtpAccDate.DateTime, CmbFundFrom.Text, CmbStockCode.Text, " ", CmbAgentFrom.Text, g_CurrentCompanyID)
                 CalcUnit.Enabled = True
 
                 'Enable  and Show Available Unit
@@ -590,7 +593,7 @@ Public Class UcUTFUnitTransfer
                             Else
                                 row.qFundCode = CmbFundTo.Text
                                 row.qAgentCode = CmbAgentTo.Text
-                                row.TranUnit = 0
+                                row.TranUnit = Math.Round(CalcUnit.Value, iUnitRound, MidpointRounding.AwayFromZero)
                                 row.NetProceed = 0
                                 row.GrossProceed = 0
                             End If
@@ -799,7 +802,7 @@ Public Class UcUTFUnitTransfer
                 CalcUnit.Enabled = False
                 Dim iUnitRound As Integer = FendarenServices.RadarUTFService.GetUnitRounding(CmbStockCode.Text)
                 Dim AvailUnitst As New RS_RadarUTF.DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable
-                AvailUnitst = FendarenServices.RadarUTFService.GetCurrentUnitsValueforRedemption(dtpAccDate.DateTime, CmbStockCode.Text, CmbFundFrom.Text, " ", CmbAgentFrom.Text, g_CurrentCompanyID)
+                AvailUnitst = FendarenServices.RadarUTFService.GetCurrentUnitsValueforRedemption(dtpAccDate.DateTime, CmbFundFrom.Text, CmbStockCode.Text, " ", CmbAgentFrom.Text, g_CurrentCompanyID)
 
                 If AvailUnitst.Rows.Count >= 1 Then
                     TotalUnit = Convert.ToDouble(AvailUnitst.Item(0).TotalUnits)
