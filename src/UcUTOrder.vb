@@ -352,11 +352,11 @@ Public Class UcUTOrder
                 e.Valid = False
                 view.SetColumnError(gccFundCode, MYLanguage.Stc_SelectFund)
             End If
-            If CmbTranMode.EditValue.ToString = "Sell" AndAlso view.GetRowCellValue(e.RowHandle, gccOrderUnit) > view.GetRowCellValue(e.RowHandle, gccTotalHolding) Then
+            If CmbTranMode.EditValue.ToString = "Sell" AndAlso view.GetRowCellValue(e.RowHandle, gccOrderUnit) > If(IsDBNull(view.GetRowCellValue(e.RowHandle, gccTotalHolding)), 0D, view.GetRowCellValue(e.RowHandle, gccTotalHolding)) Then
                 e.Valid = False
                 view.SetColumnError(gccOrderUnit, MYLanguage.Stc_UnitsExceedHolding)
             Else
-                view.ClearColumnErrors()
+                view.SetColumnError(gccOrderUnit, "")
             End If
         Catch ex As Exception
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True) Then Throw
