@@ -73,8 +73,9 @@ Public Class UcUserFundGrpList
 
     Private Sub BtnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
         Try
-            Dim F As New FormUserFundGrp
-            F.ShowDialog()
+            Using F As New FormUserFundGrp
+                F.ShowDialog()
+            End Using
             ' The grid is reloaded whether the dialog saved or was cancelled.
             FillGrid()
         Catch ex As Exception
@@ -127,11 +128,12 @@ Public Class UcUserFundGrpList
             ' Negative handles (nothing focused, group rows) are skipped, so Edit does nothing
             ' without a data row focused.
             If GridViewData.FocusedRowHandle > -1 Then
-                Dim F As New FormUserFundGrp
-                ' "U_ID" is read from the underlying row and must match the grid column's
-                ' FieldName.
-                F.Set_UserID(GridViewData.GetDataRow(GridViewData.FocusedRowHandle).Item("U_ID").ToString)
-                F.ShowDialog()
+                Using F As New FormUserFundGrp
+                    ' "U_ID" is read from the underlying row and must match the grid column's
+                    ' FieldName.
+                    F.Set_UserID(GridViewData.GetDataRow(GridViewData.FocusedRowHandle).Item("U_ID").ToString)
+                    F.ShowDialog()
+                End Using
                 FillGrid()
             End If
         Catch ex As Exception
