@@ -168,17 +168,16 @@ Partial Public Class UcUTFMatchingNew
                 Grid_Data.DataSource = DT
                 GridView.BestFitColumns()
                 GridView.ExpandAllGroups()
-                ' With no rows, Compute returns DBNull, which cannot convert to Decimal. The
-                ' exception goes to the handler below and bSumCalc stays False.
-                calcSumUnits.Value = DT.Compute("Sum(TranUnit)", "")
-                calcSumGrossProceed.Value = DT.Compute("Sum(GrossProceed)", "")
+                ' With no rows, Compute returns DBNull, and SumOrZero shows that total as zero.
+                calcSumUnits.Value = SumOrZero("Sum(TranUnit)")
+                calcSumGrossProceed.Value = SumOrZero("Sum(GrossProceed)")
                 ' The rebate sum is added, not subtracted: charges of 150 and rebates of 30 show
                 ' 180.
-                calcSumUpfrontCharge.Value = DT.Compute("Sum(UpfrontCharge)", "") + DT.Compute("Sum(UpfrontRebate)", "")
-                calcSumBankCharges.Value = DT.Compute("Sum(BankCharges)", "")
-                calcSumServiceFee.Value = DT.Compute("Sum(ServiceFee)", "")
-                calcSumNetInvAmt.Value = DT.Compute("Sum(NetInvAmt)", "")
-                CalcSumGSTAmount.Value = DT.Compute("Sum(GSTAmount)", "")
+                calcSumUpfrontCharge.Value = SumOrZero("Sum(UpfrontCharge)") + SumOrZero("Sum(UpfrontRebate)")
+                calcSumBankCharges.Value = SumOrZero("Sum(BankCharges)")
+                calcSumServiceFee.Value = SumOrZero("Sum(ServiceFee)")
+                calcSumNetInvAmt.Value = SumOrZero("Sum(NetInvAmt)")
+                CalcSumGSTAmount.Value = SumOrZero("Sum(GSTAmount)")
 
                 bGridCalc = True
                 bSumCalc = True
@@ -202,5 +201,11 @@ Partial Public Class UcUTFMatchingNew
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") = True Then Throw
         End Try
     End Sub
+
+    Private Function SumOrZero(ByVal sExpr As String) As Decimal
+        Dim oSum As Object = DT.Compute(sExpr, "")
+        If IsDBNull(oSum) Then Return 0
+        Return Convert.ToDecimal(oSum)
+    End Function
 
 End Class
