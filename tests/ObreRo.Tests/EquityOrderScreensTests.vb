@@ -166,6 +166,43 @@ Public Class EquityOrderScreensTests
         Assert.Equal(34400.0, CDbl(saved(0)("OrderCost")))
     End Sub
 
+    ' EQUITY > Order Amendment: the screen starts on the business date, not the clock's date.
+    <Fact>
+    Public Sub OrderAmendmentStartsOnTheBusinessDate()
+        SignIn()
+        Dim UCRSOrderAmendment As New ObreRo.UcRSOrderAmendment
+        Dim tradeDate As Date, settleDate As Date
+        OpenTab(UCRSOrderAmendment, "Order Amendment", Sub()
+                                                           tradeDate = Find(Of DateEdit)(UCRSOrderAmendment, "DtTradeDate").DateTime
+                                                           settleDate = Find(Of DateEdit)(UCRSOrderAmendment, "DtSettleDate").DateTime
+                                                       End Sub)
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Assert.Equal(bizDate, tradeDate)
+        Assert.Equal(bizDate, settleDate)
+    End Sub
+
+    ' EQUITY > Order Amendment: when the server refuses the update of the orders, the error is
+    ' shown and the save is not reported done.
+    <Fact>
+    Public Sub OrderAmendmentWhoseUpdateFailsIsNotReportedSaved()
+        SignIn()
+        Dim UCRSOrderAmendment As New ObreRo.UcRSOrderAmendment
+        Dim stored As DataColumn = AppServer.Store.Table("FoEqtPositionTrn").Columns("AlloCost")
+        OpenTab(UCRSOrderAmendment, "Order Amendment", Sub()
+                                                           WhenShown(Of ObreRo.FormRadarStockOrderList)(Sub(list) DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList")))
+                                                           Find(Of LookUpEdit)(UCRSOrderAmendment, "CmbStock").EditValue = "5225"
+                                                           Messages.Clear()
+                                                           stored.ReadOnly = True
+                                                           Try
+                                                               Press(UCRSOrderAmendment, "BtnSave")
+                                                           Finally
+                                                               stored.ReadOnly = False
+                                                           End Try
+                                                       End Sub)
+        Assert.NotEmpty(Messages)
+        Assert.DoesNotContain(FendarenMultilingual.Class_EN_US.Str_SuccessfullySaved_Order, Messages)
+    End Sub
+
     ' PRIVATE BANKING > EQT Print Confirmation: the purchase and sale confirmation of every
     ' transaction code, on the local layout and business date.
     <Fact>
@@ -291,6 +328,22 @@ Public Class EquityOrderScreensTests
                           End Sub)
     End Sub
 
+    ' EQUITY > Re-Allocation: a fund's exchange rate entered as zero gives it no settled value.
+    <Fact>
+    Public Sub ReAllocationSettlesNothingAtAZeroExchangeRate()
+        SignIn()
+        Dim UCRsReAllocation As New ObreRo.UcRSReAllocation
+        Dim settled As Object = Nothing
+        OpenTab(UCRsReAllocation, "Re-Allocation", Sub()
+                                                       WhenShown(Of ObreRo.FormRadarStockOrderList)(Sub(list) DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList")))
+                                                       Find(Of LookUpEdit)(UCRsReAllocation, "CmbStock").EditValue = "5819"
+                                                       Dim grid As GridView = View(UCRsReAllocation, "GridOrderAllocation")
+                                                       grid.SetRowCellValue(0, "ERate", 0)
+                                                       settled = grid.GetRowCellValue(0, "WSSettledValue")
+                                                   End Sub)
+        Assert.Equal(0.0, CDbl(settled))
+    End Sub
+
     ' EQUITY > Single Fund: choosing the fund lists its equity holdings, each weighed in the fund's
     ' NAV at its last price; saving with no quantity ordered is refused.
     <Fact>
@@ -319,6 +372,29 @@ Public Class EquityOrderScreensTests
         Dim bank As DataRow = listed.Select("qStockCode = '5819'").Single()
         Assert.Equal(1000.0, CDbl(bank("CurrentHolding")))
         Assert.Equal(0.2512, CDbl(bank("CPercent")))
+    End Sub
+
+    ' EQUITY > Single Fund: choosing another fund and answering No to the reset keeps the loaded fund
+    ' in the fund box, beside its orders.
+    <Fact>
+    Public Sub SingleFundOrderKeepsTheLoadedFundWhenTheResetIsRefused()
+        SignIn()
+        Dim UCOrderSingleFund As New ObreRo.UcRSOrderSingleFund
+        Dim shownFund As String = Nothing, listed As DataTable = Nothing, loaded As DataTable = Nothing
+        OpenTab(UCOrderSingleFund, "Order Single Fund", Sub()
+                                                            Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(UCOrderSingleFund, "CmbFundCode")
+                                                            Dim leave = Sub() GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fund, {EventArgs.Empty})
+                                                            fund.SetMyValue("FUND03")
+                                                            leave()
+                                                            loaded = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                            fund.SetMyValue("FUND01")
+                                                            Answers.Enqueue(DialogResult.No)
+                                                            leave()
+                                                            shownFund = fund.Text
+                                                            listed = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                        End Sub)
+        Assert.Same(loaded, listed)
+        Assert.Equal("FUND03", shownFund)
     End Sub
 
 End Class

@@ -159,4 +159,68 @@ Public Class Jobs61ATests
         Assert.Equal(250000D, CDec(units))
     End Sub
 
+    ' PORTFOLIO > Universal Product Transaction, Close: List Holding closed with nothing picked leaves the
+    ' screen as it was; opened again, the holding GENMSTJ61 picked loads its 250,000 units.
+    <Fact>
+    Public Sub UniversalProductListHoldingLoadsAfterAPickCancelled()
+        SignIn()
+        Dim uc As New UcRPUniversalProductTran
+        Dim units As String = Nothing
+        OpenTab(uc, "Universal Product Transaction", Sub()
+                                                         uc.cmbTranType.SelectedIndex = 1
+                                                         WhenShown(Of FormGENHolding)(Sub(f) f.Close())
+                                                         Press(uc, "btnHolding")
+                                                         WhenShown(Of FormGENHolding)(Sub(f)
+                                                                                          f.cmbStockCode.SetMyValue("CPN2027")
+                                                                                          Press(f, "btnList")
+                                                                                          f.gvUPT.SelectRow(ListedIn(f.gcUPT, "qMasterID").IndexOf("GENMSTJ61"))
+                                                                                          Press(f, "btnSelect")
+                                                                                      End Sub)
+                                                         Press(uc, "btnHolding")
+                                                         units = uc.txtUnit.Text
+                                                     End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(250000D, CDec(units))
+    End Sub
+
+    ' PORTFOLIO > Universal Product Transaction, Edit: a new product opened on the average method and
+    ' loaded again from the listing shows the average method.
+    <Fact>
+    Public Sub UniversalProductEditShowsTheAverageMethodOfTheTransactionLoaded()
+        SignIn()
+        Dim uc As New UcRPUniversalProductTran
+        Dim stockCode As String = "UPTA" & Guid.NewGuid().ToString("N").Substring(0, 4).ToUpper()
+        Dim shown As Object = Nothing
+        OpenTab(uc, "Universal Product Transaction", Sub()
+                                                         uc.chkNew.Checked = True
+                                                         uc.txtNewStockCode.Text = stockCode
+                                                         uc.mmStockName.Text = "Universal product on average"
+                                                         uc.cmbAssetAccType.SetMyValue("ASSETA01")
+                                                         uc.cmbValMethod.SetMyValue("AMORT")
+                                                         uc.cmbExcelBasis.SelectedIndex = 3
+                                                         uc.cmbParcelAve.SelectedIndex = 1
+                                                         uc.txtInterestRate.Text = "0.05"
+                                                         uc.txtFrequency.Text = "6"
+                                                         uc.txtUnit.Text = "1000"
+                                                         uc.txtPrice.Text = "1"
+                                                         uc.gvUPT.SetRowCellValue(0, "qFundCode", "FUND01")
+                                                         uc.gvUPT.SetRowCellValue(0, "UnitFaceValue", 1000)
+                                                         Press(uc, "btnSave")
+                                                         uc.cmbTranType.SelectedIndex = 2
+                                                         WhenShown(Of FormGENTrnListing)(Sub(f)
+                                                                                             f.cmbStockCode.EditValue = stockCode
+                                                                                             Press(f, "btnSearch")
+                                                                                             f.gvTrnList.FocusedRowHandle = 0
+                                                                                             Press(f, "btnSelect")
+                                                                                         End Sub)
+                                                         Press(uc, "btnTrnList")
+                                                         shown = uc.cmbParcelAve.EditValue
+                                                     End Sub)
+        For Each table As String In {"aaAAASecuritySdf", "aaDerSecurityPdf", "BoAAAPositionTrn", "BoAAAPositionMstHst"}
+            AppServer.Store.Delete(table, "qStockCode", stockCode)
+        Next
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_Saved}, Messages)
+        Assert.Equal("Average", shown)
+    End Sub
+
 End Class

@@ -59,6 +59,36 @@ Public Class Jobs62CTests
         Assert.Equal(before, others())
     End Sub
 
+    ' UTF > Unit Transfer: Edit of a transfer of another trade date than the screen's loads that
+    ' transfer, and Update moves the new units out of one fund and into the other.
+    <Fact>
+    Public Sub UnitTransferUpdateOfAnotherDatesTransferRewritesBothLegsOfIt()
+        SignIn()
+        Dim tradeDate As New Date(2031, 3, 3)
+        Dim groups As String() = {"UTG62D", "UTG62E"}.Select(Function(g) g & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()).ToArray()
+        For Each group In groups
+            For Each leg In {({"K", "UK", "FUND01", "-1000"}), ({"J", "UJ", "FUND02", "1000"})}
+                AppServer.Store.Insert("FoUTFPositionTrn", "qUTFTrnID", group & leg(0), "qUTFOrderID", "", "qUTFGroupID", group, "qTrnCode", leg(1), "qFundCode", leg(2), "qStockCode", "UTF001", "qAgentCode", "AGT01",
+                                       "TradeDate", tradeDate, "ValueDate", tradeDate, "TranUnit", CDec(leg(3)), "GrossProceed", 0D, "TransferFee", 0D, "ExcludeCost", False, "FullRedemption", False, "Uploaded", "F")
+            Next
+        Next
+        Dim loaded As String = Nothing
+        Dim uc As New UcUTFUnitTransfer
+        OpenTab(uc, "Unit Transfer", Sub()
+                                         Dim view = ViewOf(uc, "GCUnitTransfer")
+                                         Dim rows = CType(view.GridControl.DataSource, DataTable)
+                                         view.FocusedRowHandle = view.GetRowHandle(rows.Rows.IndexOf(rows.Select("ID = '" & groups(1) & "'")(0)))
+                                         ClickRowButton(view, 0)
+                                         loaded = Find(Of LabelControl)(uc, "LblTransferID").Text
+                                         Find(Of CalcEdit)(uc, "CalcUnit").Value = 1500D
+                                         Answers.Enqueue(DialogResult.OK)
+                                         Press(uc, "BtnSave")
+                                     End Sub)
+        Dim units = Function(id As String) CDec(AppServer.Store.Table("FoUTFPositionTrn").Select("qUTFTrnID = '" & id & "'")(0)("TranUnit"))
+        Assert.Equal(groups(1), loaded)
+        Assert.Equal({-1500D, 1500D, -1000D, 1000D}, {units(groups(1) & "K"), units(groups(1) & "J"), units(groups(0) & "K"), units(groups(0) & "J")})
+    End Sub
+
     ' UTF > Income Distribution Event, daily distribution: the UTF chosen is reinvested on its open unit
     ' pricing date (UTF001: 5 January 2026); View lists the UTF's daily distributions of the ex-dates
     ' chosen (UTF001 from 2 to 3 January 2026: FUND01's and FUND02's, not FUND03's of the 4th). Both
@@ -101,6 +131,28 @@ Public Class Jobs62CTests
         Assert.Contains("Save Success!", Messages)
         Assert.Equal({"FUND01 DR 2026-01-02 2026-01-05 10000 4 3 13.5 12", "FUND02 DR 2026-01-03 2026-01-05 20000 8 3 27 24"}, booked)
         Assert.Empty(listedAgain)
+    End Sub
+
+    ' UTF > Income Distribution Event, daily distribution: a net amount edited twice scales the parts of
+    ' the distribution as listed, not as the first edit left them (FUND01 on 2 January 2026: net 12.00
+    ' of 12.00 taxable and 1.50 non-taxable income, cut to 6.00 and then to 9.00, keeps three quarters).
+    <Fact>
+    Public Sub DailyIncomeDistributionEditedTwiceScalesTheListedParts()
+        SignIn()
+        Dim uc As New UcUTFHomeIncomeDistEvent
+        Dim parts As Decimal() = Nothing
+        OpenTab(uc, "Income Distribution Event", Sub()
+                                                     uc.xtcEvent.SelectedTabPage = uc.xtpDailyDistEvent
+                                                     Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbDailyStockCode").SetMyValue("UTF001")
+                                                     Find(Of DateEdit)(uc, "dtpDailyExDateFrom").EditValue = New Date(2026, 1, 2)
+                                                     Find(Of DateEdit)(uc, "dtpDailyExDateTo").EditValue = New Date(2026, 1, 2)
+                                                     Press(uc, "btnDailyView")
+                                                     Dim gv = ViewOf(uc, "gcDailyIncDist")
+                                                     gv.SetRowCellValue(0, gv.Columns("NetDistAmount"), 6D)
+                                                     gv.SetRowCellValue(0, gv.Columns("NetDistAmount"), 9D)
+                                                     parts = {"TaxableIncome", "NonTaxableInc", "TotalDistribution"}.Select(Function(c) CDec(gv.GetRowCellValue(0, gv.Columns(c)))).ToArray()
+                                                 End Sub)
+        Assert.Equal({9D, 1.13D, 10.13D}, parts)
     End Sub
 
     ' AGENCY > Agent, attribute entry (as the agent screen opens it for a status): an attribute code

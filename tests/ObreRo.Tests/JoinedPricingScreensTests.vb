@@ -39,6 +39,45 @@ Public Class JoinedPricingScreensTests
         Assert.Equal("T", CStr(AppServer.Store.Table("BoAAAUPricingTrn").Select("qFundCode = 'UPJR02'")(0)("CloseFlag")))
     End Sub
 
+    ' UNIT PRICING > Process Unit Pricing > Re-Open with a fund group, in fund pricing mode: the
+    ' closed fund ticked on the last row of the list is re-opened in the store.
+    <Fact>
+    Public Sub ReOpenWithAFundGroupReOpensTheFundTickedOnTheLastRow()
+        SignIn()
+        Dim uc As New UcRUPProcUnitPricing
+        Dim pricingDate As Date = #2032-08-16#
+        Dim store As DataTable = AppServer.Store.Table("BoAAAUPricingTrn")
+        Dim added As New List(Of DataRow)
+        For Each fund As String In {"UPJR01", "UPJR02"}
+            Dim row As DataRow = store.NewRow()
+            row("qFundCode") = fund
+            row("qValDate") = pricingDate
+            row("CloseFlag") = "T"
+            store.Rows.Add(row)
+            added.Add(row)
+        Next
+        Dim listed As List(Of String) = Nothing
+        Dim flags As String() = Nothing
+        Try
+            OpenTab(uc, "Process Unit Pricing", Sub()
+                                                    uc.cboPricingMode.SelectedIndex = 1
+                                                    uc.CmbFundGrp.EditValue = "ALLFUNDS"
+                                                    uc.DateEditPricingDate.DateTime = pricingDate
+                                                    listed = ListedIn(uc.GridMain, "qFundCode")
+                                                    uc.BandedGridView1.SetRowCellValue(listed.Count - 1, "chkSelect", True)
+                                                    Answers.Enqueue(DialogResult.Yes)
+                                                    uc.btnReOpenUP.PerformClick()
+                                                End Sub)
+            flags = listed.Select(Function(f) CStr(store.Select("qFundCode = '" & f & "'").Single(Function(r) CDate(r("qValDate")) = pricingDate)("CloseFlag"))).ToArray()
+        Finally
+            For Each row As DataRow In added
+                If row.RowState <> DataRowState.Detached Then store.Rows.Remove(row)
+            Next
+        End Try
+        Assert.Equal(2, listed.Count)
+        Assert.Equal({"T", "N"}, flags)
+    End Sub
+
     ' UNIT PRICING > Process Unit Pricing > Multi Class SDF, edited by base fund: Next with no fund is
     ' refused; the base fund's classes are listed (linked ones apart, other class types left out),
     ' a class is added and the linked one removed, and Finish saves the links to the store.

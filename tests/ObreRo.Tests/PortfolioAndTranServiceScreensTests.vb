@@ -258,6 +258,22 @@ Public Class PortfolioAndTranServiceScreensTests
         Assert.Equal(first.Rows.Count, AppServer.Store.Table("BoAAAPHMSettleLegSdf").Select("qCPCode = 'TRU01'").Length)
     End Sub
 
+    ' PORTFOLIO > Daily Cycle > Portfolio Holding Match: a status box ticked before any import still
+    ' unticks when another status box is ticked.
+    <Fact>
+    Public Sub HoldingMatchStatusBoxesStayExclusiveBeforeAnImport()
+        SignIn()
+        Dim UC As New ObreRo.UcRPPortHoldingMatch
+        Dim matchTicked As Boolean = True
+        OpenTab(UC, "Portfolio Holding Match",
+                Sub()
+                    Find(Of CheckEdit)(UC, "ChkFilterMatch").Checked = True
+                    Find(Of CheckEdit)(UC, "ChkFilterNotMatch").Checked = True
+                    matchTicked = Find(Of CheckEdit)(UC, "ChkFilterMatch").Checked
+                End Sub)
+        Assert.False(matchTicked)
+    End Sub
+
     ' PORTFOLIO > Daily Cycle > Portfolio Holding Match > Custodian and Excel Column: the custodians
     ' (those with a BIC code) are listed with matching on or off, and a switch saved is listed again;
     ' an Excel column mapping is not saved with a column left blank, a new one is saved and listed,

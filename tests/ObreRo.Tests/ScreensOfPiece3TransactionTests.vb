@@ -444,6 +444,41 @@ Public Class ScreensOfPiece3TransactionTests
         End Try
     End Sub
 
+    ' Simple Settlement: the forex trades listed offer no forex option.
+    <Fact>
+    Public Sub SimpleSettlementOffersNoForexOptionForForexTrades()
+        SignIn()
+        Dim oUC As New UcRPSimpleSettlement
+        Dim forexOffered As Boolean = True
+        OpenTabCheckingLoad(oUC, "Simple Settlement Screen", Sub()
+                                                     Pick(oUC, "CmbProductType", "FRX")
+                                                     Press(oUC, "btnListTran")
+                                                     forexOffered = Find(Of CheckEdit)(oUC, "ChkForex").Enabled
+                                                 End Sub)
+        Assert.False(forexOffered)
+    End Sub
+
+    ' Simple Settlement, Reverse: with the settlements listed filtered down to one, Select All ticks
+    ' that one only.
+    <Fact>
+    Public Sub SimpleSettlementSelectAllTicksOnlyTheSettlementShown()
+        SignIn()
+        Dim oUC As New UcRPSimpleSettlement
+        Dim shown As String = Nothing, ticked As String() = Nothing
+        OpenTabCheckingLoad(oUC, "Simple Settlement Screen", Sub()
+                                                     Pick(oUC, "CmbProductType", "EQT")
+                                                     Find(Of ComboBoxEdit)(oUC, "CmbAction").SelectedIndex = 1
+                                                     Press(oUC, "btnListTran")
+                                                     Dim settlements As DataTable = CType(Find(Of GridControl)(oUC, "gcUnsettleTran").DataSource, DataTable)
+                                                     Assert.True(settlements.Rows.Count > 1)
+                                                     shown = CStr(settlements.Rows(settlements.Rows.Count - 1)("qSettleID"))
+                                                     oUC.GridViewReversal.ActiveFilterString = "[qSettleID] = '" & shown & "'"
+                                                     Find(Of CheckEdit)(oUC, "chkSelectAll").Checked = True
+                                                     ticked = settlements.Select("Selection = True").Select(Function(r) CStr(r("qSettleID"))).ToArray()
+                                                 End Sub)
+        Assert.Equal({shown}, ticked)
+    End Sub
+
     ' ---- Helpers ----
 
     ''' <summary>Opens the screen in a tab as its ribbon handler does; message boxes the screen shows while it

@@ -202,6 +202,33 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal({"FUND01/5347/SP/2000/13/BRK01/MANAGE01"}, orders)
     End Sub
 
+    ' EQUITY > Order: on a sale of 10,000 of FUND01's 20,000 units of 1155, the target percent
+    ' shown after the fund's rate is edited is below its current percent, not above it.
+    <Fact>
+    Public Sub OrderScreenSaleKeepsItsTargetPercentBelowTheCurrentOneWhenTheRateIsEdited()
+        SignIn()
+        Dim current As Double, target As Double
+        Dim screen As New UcRSOrderMultiFund
+        OpenTab(screen, "Order", Sub()
+                                     Dim grid As GridView = View(screen, "GridStockMain")
+                                     Find(Of CheckedComboBoxEdit)(screen, "ChkCmbMng").EditValue = "'MANAGE01', 'MANAGE02'"
+                                     Find(Of ComboBoxEdit)(screen, "CmbBuySell").SelectedIndex = 1
+                                     Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbExchange").SetMyValue("KLSE")
+                                     UiDriver.PickFromList(screen, "CmbSec", "1155", Controls.ButtonPredefines.Combo)
+                                     Dim security As LookUpEdit = Find(Of LookUpEdit)(screen, "CmbSec")
+                                     security.ShowPopup()
+                                     security.ClosePopup()
+                                     Find(Of TextEdit)(screen, "TxtPrice").Text = "9.50"
+                                     Dim row As Integer = FindRow(grid, "qFundCode", "FUND01")
+                                     current = CDbl(grid.GetRowCellValue(row, "CPercent"))
+                                     grid.SetRowCellValue(row, "Broker1", 10000)
+                                     grid.SetRowCellValue(row, "ERate", 1)
+                                     target = CDbl(grid.GetRowCellValue(row, "TPercent"))
+                                 End Sub)
+        Assert.True(current > 0)
+        Assert.Equal(Math.Round(current - 10000 * 9.5 * 100 / 50000000, 4), Math.Round(target, 4))
+    End Sub
+
     ' EQUITY > Order Fund View: fund group GRP01's portfolio value is its funds' latest NAVs
     ' (FUND01 50,000,000 and FUND02 20,000,000), and each holding shows its share of it.
     <Fact>
@@ -524,6 +551,38 @@ Public Class ScreensOfPiece4Tests
         Assert.Equal("PC", CStr(cancelled.Single(Function(r) CStr(r("qFundCode")) = "FUND01")("OmgeoFlag")))
     End Sub
 
+    ' A cancelled group is not loaded again when the order list is closed without a pick.
+    <Fact>
+    Public Sub CancelledGroupIsNotReloadedWhenTheOrderListIsClosedWithoutAPick()
+        SignIn()
+        Dim stock As String = "CO" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("aaAAASecuritySdf", "qStockCode", stock, "StockName", "Cancel test equity", "qProductType", "EQT", "StockCurrency", "MYR", "Exchange", "KLSE", "Inactive", "0")
+        AppServer.Store.Insert("pv_FoEqtPositionTrnSecuritySdfSelect", "qStockCode", stock, "StockName", "Cancel test equity")
+        AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", "STK" & stock, "qOrderID", "ORD" & stock, "qInstructionID", "N/A", "OrderGrpID", "GRP" & stock, "qTrnCode", "SP", "qManagerCode", "MANAGE01", "qFundCode", "FUND01", "qStockCode", stock,
+                               "SettCurrency", "MYR", "TradeDate", New Date(2026, 12, 10), "SettleDate", New Date(2026, 12, 14), "ValueDate", New Date(2026, 12, 14), "qCPCode", "BRK01", "OrderQty", "1000", "OrderPrice", "2.5", "AlloQty", "0", "AlloPrice", "0",
+                               "Uploaded", "A", "OmgeoFlag", "M", "qOrderBreachID", "N/A", "qAlloBreachID", "N/A", "DealerKeyInBy", "dealer", "Remark", "", "Inactive", "0")
+        Dim screen As New UcRSCancelOrder
+        Dim rowsAfter As Integer = -1, cancelEnabled As Boolean = True
+        OpenTab(screen, "Cancel Order", Sub()
+                                            WhenShown(Of FormRadarStockOrderList)(Sub(list) DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList")))
+                                            Find(Of LookUpEdit)(screen, "CmbStock").EditValue = stock
+                                            Dim grid As GridView = View(screen, "GridCancelOrder")
+                                            Assert.Equal(1, grid.RowCount)
+                                            PressAnsweringYes(screen, "BtnCancel")
+                                            Assert.Contains(Class_EN_US.Str_OrderCancelled, Messages)
+                                            WhenShown(Of FormRadarStockOrderList)(Sub(list)
+                                                                                  End Sub)
+                                            Press(screen, "BtnListOrder")
+                                            rowsAfter = grid.RowCount
+                                            cancelEnabled = Find(Of SimpleButton)(screen, "BtnCancel").Enabled
+                                        End Sub)
+        For Each row As DataRow In AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & stock & "'").Concat(AppServer.Store.Table("pv_FoEqtPositionTrnSecuritySdfSelect").Select("qStockCode = '" & stock & "'")).Concat(AppServer.Store.Table("FoEqtPositionTrn").Select("qStockCode = '" & stock & "'"))
+            row.Table.Rows.Remove(row)
+        Next
+        Assert.Equal(0, rowsAfter)
+        Assert.False(cancelEnabled)
+    End Sub
+
     <Fact>
     Public Sub BrokerViewListsAStocksHoldingsAndWorksOutTheVarianceToTheCdsBalance()
         SignIn()
@@ -547,6 +606,26 @@ Public Class ScreensOfPiece4Tests
                                            fund2 = FindRow(grid, "qFundCode", "FUND02")
                                            Assert.Equal(0.0, CDbl(grid.GetRowCellValue(fund2, "Variances")))
                                            Assert.Equal("True", CStr(grid.GetRowCellValue(fund2, "Checking")))
+                                       End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    ' A fund picked narrows the listed holdings to its own, and the CDS balance entered goes to that holding.
+    <Fact>
+    Public Sub BrokerViewShowsThePickedFundsHoldingAndTakesItsCdsBalance()
+        SignIn()
+        Dim screen As New UcRSBrokerView
+        OpenTab(screen, "Broker View", Sub()
+                                           Dim stock As FendarenControls.FendarenLookUpEdit = Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbStockCode")
+                                           stock.SetMyValue("5347")
+                                           GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(stock, {EventArgs.Empty})
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbFundCode").SetMyValue("FUND02")
+                                           Dim grid As GridView = View(screen, "GridBrokerView")
+                                           Assert.Equal(1, grid.RowCount)
+                                           Assert.Equal("FUND02", CStr(grid.GetRowCellValue(0, "qFundCode")))
+                                           grid.SetRowCellValue(0, "AsPerCDS", 2500.0)
+                                           Assert.Equal(0.0, CDbl(grid.GetRowCellValue(0, "Variances")))
+                                           Assert.Equal("True", CStr(grid.GetRowCellValue(0, "Checking")))
                                        End Sub)
         Assert.Empty(Messages)
     End Sub

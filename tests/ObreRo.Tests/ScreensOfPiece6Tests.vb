@@ -681,6 +681,26 @@ Public Class ScreensOfPiece6Tests
         Assert.Equal(1, CInt(parcel("RentedFlag")))
         Assert.Equal(MainMdl.MYLanguage.Str_SuccessfullySaved, Assert.Single(Messages))
     End Sub
+    ' Property > Rent: a gross rent typed that the lettable area does not divide evenly (1000 on the
+    ' parcel's 1200 square feet) stays as typed, and the rent per square foot follows it.
+    <Fact>
+    Public Sub RentKeepsTheGrossRentTyped()
+        SignIn()
+        Dim uc As New UcRProRentParcel
+        Dim gross As String = Nothing
+        Dim perSF As String = Nothing
+        OpenTab(uc, "Rent", Sub()
+                                uc.CmbFundCode.SetMyValue("FUND01")
+                                uc.CmbStockCode.SetMyValue("PR001")
+                                uc.CmbParcelCode.SetMyValue("PARCEL96")
+                                GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbParcelCode, {EventArgs.Empty})
+                                uc.TxtGrossRent.Text = "1000"
+                                gross = uc.TxtGrossRent.Text
+                                perSF = uc.TxtRentPerSF.Text
+                            End Sub)
+        Assert.Equal("1000", gross)
+        Assert.Equal("0.833333", perSF)
+    End Sub
     ' Portfolio > Bond LCDNCD Process Flow: the bond picked shows its name and dates; an LCD moved more
     ' than 3 months asks first and, cancelled, stays on the page; dates moved within 3 months go on to
     ' the coupons (none: no reversal date), and Process on the result page stores the new LCD and NCD

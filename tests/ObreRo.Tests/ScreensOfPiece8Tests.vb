@@ -244,6 +244,21 @@ Public Class ScreensOfPiece8Tests
                                                  End Sub)
     End Sub
 
+    ' An event that fails to load (a stored event with no stock) leaves the totals recomputed as before.
+    <Fact>
+    Public Sub IncomeDistEventStillRecomputesTotalsAfterAnEventFailsToLoad()
+        SignIn()
+        Dim eventID As String = "E7" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        AppServer.Store.Insert("aaUTFIncomeDistEvent", "qEventID", eventID)
+        Dim ucTemp As New UcUTFHomeIncomeDistEvent
+        Tab(ucTemp, "Income Distribution Event", Sub()
+                                                     Find(Of Control)(ucTemp, "cmbEventID").Text = eventID
+                                                     Calc(ucTemp, "calcTaxIncome").Value = 1000D
+                                                     Calc(ucTemp, "calcNonTaxInc").Value = 200D
+                                                     Assert.Equal(1200D, Calc(ucTemp, "calcTotDist").Value)
+                                                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub IncomeDistMethodListsTheMethodsOfEachFund()
         SignIn()
@@ -768,6 +783,39 @@ Public Class ScreensOfPiece8Tests
         Assert.All(legs, Sub(r) Assert.Equal("C", Convert.ToString(r("Uploaded"))))
         Assert.Equal({"Cancelled", "Cancelled"}, listedAfter)
         Assert.Equal(before, others())
+    End Sub
+
+    ' A switch whose Cancel is declined stays as it was: the switch saved next takes a group of its own,
+    ' and its switch-in leg the counterparty of the security switched into (P8UTB's P8CPB).
+    <Fact>
+    Public Sub FundSwitchSavedAfterADeclinedCancelTakesAGroupOfItsOwn()
+        SignIn()
+        Dim first As String = "F" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim second As String = "F" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim ucTemp As New UcUTFFundSwitch
+        Dim saveSwitch = Sub(fund As String)
+                             Find(Of BaseEdit)(ucTemp, "cmbStockFrom").EditValue = "P8UTA"
+                             Find(Of BaseEdit)(ucTemp, "CmbFundCode").EditValue = fund
+                             Find(Of BaseEdit)(ucTemp, "CmbAgentCode").EditValue = "AGT01"
+                             Find(Of BaseEdit)(ucTemp, "CmbStockTo").EditValue = "P8UTB"
+                             Calc(ucTemp, "CalcEditUnitFrom").Value = 10D
+                             Calc(ucTemp, "CalcEditUnitTo").Value = 8D
+                             Answers.Enqueue(DialogResult.OK)
+                             Press(ucTemp, "btnSave")
+                         End Sub
+        Tab(ucTemp, "Fund Switch Screen", Sub()
+                                              saveSwitch(first)
+                                              Dim view = ViewOf(ucTemp, "GridControlFundSwitch")
+                                              Dim rows = CType(view.GridControl.DataSource, DataTable)
+                                              Answers.Enqueue(DialogResult.Cancel)
+                                              ClickCell(view, view.GetRowHandle(rows.Rows.IndexOf(rows.Select("qFundCode = '" & first & "' AND qTrnCode = 'UO'")(0))), view.Columns("Edit"), 75)
+                                              saveSwitch(second)
+                                          End Sub)
+        Dim legsOf = Function(fund As String) StoreRows("FoUTFPositionTrn").Where(Function(r) Convert.ToString(r("qFundCode")) = fund).OrderBy(Function(r) Convert.ToString(r("qTrnCode"))).ToArray()
+        Assert.Equal(2, legsOf(second).Length)
+        Assert.DoesNotContain(Convert.ToString(legsOf(first)(0)("qUTFGroupID")), legsOf(second).Select(Function(r) Convert.ToString(r("qUTFGroupID"))))
+        Assert.All(legsOf(first), Sub(r) Assert.Equal("N", Convert.ToString(r("Uploaded"))))
+        Assert.Equal({"P8CPB", "P8CPA"}, legsOf(second).Select(Function(r) Convert.ToString(r("qCPCode"))).ToArray())
     End Sub
 
     ' ---- UTF: unit transfer ----

@@ -591,6 +591,21 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal("Re-Unitisatin Process Done for UTF Stock Code: UTF001 on " & bizDate.AddDays(-1).ToString("dd-MMM-yyyy") & "!", reUnitised)
     End Sub
 
+    ' Re-Unitisation picked after Change Agent (which locks the stock code) takes a stock code again.
+    <Fact>
+    Public Sub UtfAdHocProcessTakesAStockCodeForReUnitisationAfterChangeAgent()
+        SignIn()
+        Dim UCAdHoc As New ObreRo.UcUTFAdHocProcess
+        Dim stockEnabled As Boolean = False
+        OpenTab(UCAdHoc, "UTF Ad Hoc Process",
+                Sub()
+                    Find(Of ComboBoxEdit)(UCAdHoc, "CmbTranType").SelectedIndex = 2
+                    Find(Of ComboBoxEdit)(UCAdHoc, "CmbTranType").SelectedIndex = 1
+                    stockEnabled = Find(Of FendarenControls.FendarenLookUpEdit)(UCAdHoc, "cmbStockCode").Enabled
+                End Sub)
+        Assert.True(stockEnabled)
+    End Sub
+
     <Fact>
     Public Sub ChangeAgentByPortfolioGivesThePrincipalsSingleFundsTheNewAgentFromTheEffectiveDate()
         SignIn()
@@ -709,6 +724,18 @@ Public Class ScreensOfPiece9Tests
         Assert.Equal("", CStr(relisted.Select("qUTFTrnID = 'UTFUG9101'")(0)("qUTFOrderID")))
         Assert.Equal("", CStr(relisted.Select("qUTFTrnID = 'UTFUG9102'")(0)("qUTFOrderID")))
         Assert.Equal("UTFORDUG93", CStr(relisted.Select("qUTFTrnID = 'UTFUG9103'")(0)("qUTFOrderID")))
+    End Sub
+
+    <Fact>
+    Public Sub UtfOrderUnGroupBeforeAnySearchLeavesTheScreenClearable()
+        SignIn()
+        Dim UCUnGroupOrder As New ObreRo.UcUTFUnGroupOrder
+        OpenTab(UCUnGroupOrder, "UTF Order - UnGroup",
+                Sub()
+                    WithEndOfDayCompleted(Sub() Press(UCUnGroupOrder, "BtnUnGroup"))
+                    Press(UCUnGroupOrder, "BtnClear")
+                End Sub)
+        Assert.Equal({"No UTF order selected."}, Messages.ToArray())
     End Sub
 
     <Fact>

@@ -57,6 +57,23 @@ Public Class UtfScreensTests
         Assert.Equal(New Date(2027, 3, 1), CDate(StoreRows("BoUTFProcessGrpSdf", "qUTFProcessGrpID = 'UTFG5B'")(0)("ProcessDate")))
     End Sub
 
+    ' UTF > Batch Process: a group at its second script (FEEDER, cycle 1) shows its cycle and the
+    ' share of the UTF sequence already done.
+    <Fact>
+    Public Sub BatchProcessShowsTheCycleAndProgressOfTheGroupChosen()
+        SignIn()
+        Dim ucUTFBatch As New ObreRo.UcUTFBatchProcess
+        Dim cycle As String = Nothing, position As Integer = -1, scripts As Integer = 0
+        OpenTab(ucUTFBatch, "UTF Batch Processing", Sub()
+                                                        scripts = FendarenServiceRef.FendarenServices.RadarUTFService.GetProcessSequecebyRootScript("UTF").Rows.Count
+                                                        Find(Of FendarenControls.FendarenLookUpEdit)(ucUTFBatch, "CmbUTFProcessGrp").SetMyValue("FEEDER")
+                                                        cycle = Find(Of Control)(ucUTFBatch, "lblCycle").Text
+                                                        position = Find(Of DevExpress.XtraEditors.ProgressBarControl)(ucUTFBatch, "PBarCycle").Position
+                                                    End Sub)
+        Assert.Equal("1", cycle)
+        Assert.Equal(CInt(Math.Round(100 / scripts, 0)), position)
+    End Sub
+
     ' UTF > Integration Process: List without a process group loads nothing; with one it lists the
     ' group's creations and redemptions of the value dates chosen, which Send uploads.
     <Fact>
@@ -154,6 +171,33 @@ Public Class UtfScreensTests
         Dim saved = StoreRows("dtIMERUpload", "PaymentRefNo LIKE '" & refNo & "*'")
         Assert.Equal({"Siti Aminah", "Tan Ah Kow"}, saved.Select(Function(r) CStr(r("AccHolderName"))).OrderBy(Function(x) x).ToArray())
         Assert.All(saved, Sub(r) Assert.Equal("B5A", CStr(r("BatchID"))))
+    End Sub
+
+    ' PORTFOLIO > Generate RSP: a row with no scanned date (column H) does not cut off the rows after it.
+    <Fact>
+    Public Sub RspUploadsTheRowsAfterOneWithNoScannedDate()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "s5h-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim refNo As String = "PR6" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using book As New XLWorkbook()
+            Dim sheet = book.AddWorksheet("eMandate Report Template")
+            sheet.Cell(1, 8).Value = "eMandate report"
+            sheet.Cell(2, 8).Value = "Date Scanned"
+            For r As Integer = 1 To 3
+                Dim cells = {"B6A", "S01", "Seller", "Bank A", refNo & r, "Holder " & r, "1234", If(r = 2, "", "2026-11-02"), "2026-11-03", "2026-11-04", "Approved", "00", "2"}
+                For c As Integer = 0 To 12
+                    If cells(c) <> "" Then sheet.Cell(r + 2, c + 1).Value = cells(c)
+                Next
+            Next
+            book.SaveAs(file)
+        End Using
+        SignIn()
+        Dim ucRSPSdf As New ObreRo.UcUTFRSPSdf
+        OpenTab(ucRSPSdf, "Generate RSP", Sub()
+                                              ChooseFile(file)
+                                              Press(ucRSPSdf, "btnBatchUpload")
+                                          End Sub)
+        Assert.Equal({"3 records uploaded."}, Messages.ToArray())
+        Assert.Equal(3, StoreRows("dtIMERUpload", "PaymentRefNo LIKE '" & refNo & "*'").Length)
     End Sub
 
     ' UTF > UTF Entry: the fund chosen fills its agent, bank account and the agent's running campaign;
@@ -281,6 +325,39 @@ Public Class UtfScreensTests
         Assert.Contains(trnID, pending)
         Assert.Equal("1 UTF order(s) grouped into 1 order(s).", Messages.First())
         Assert.NotEqual("", CStr(StoreRows("FoUTFPositionTrn", "qUTFTrnID = '" & trnID & "'").Single()("qUTFOrderID")))
+    End Sub
+
+    ' UTF > UTF Entry: the order list's net investment footer totals the net investment amounts listed.
+    <Fact>
+    Public Sub UtfEntryFootsTheNetInvestmentColumnWithItsOwnAmounts()
+        SignIn()
+        Dim id As String = "UTFE7-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        AppServer.Store.Insert("FoUTFPositionTrn", "qUTFTrnID", id, "qUTFOrderID", "", "qCPCode", "FHE7", "qStockCode", "UTF001", "qFundCode", "FUND01", "qTrnCode", "UP",
+                               "TradeDate", #1/2/2040#, "ValueDate", #1/2/2040#, "GrossProceed", 10000D, "NetProceed", 10000D, "NetInvAmt", 9834D, "Uploaded", "N")
+        Dim UC As New ObreRo.UcUTFEntry()
+        Dim footer As String = Nothing, expected As String = Nothing
+        OpenTab(UC, "UTF Entry", Sub()
+                                     Dim orders = Find(Of DevExpress.XtraGrid.GridControl)(UC, "gcOrderList")
+                                     Assert.Contains(id, ListedIn(orders, "qUTFTrnID"))
+                                     expected = String.Format("{0:n2}", ListedIn(orders, "NetInvAmt").Where(Function(v) v <> "").Sum(Function(v) CDec(v)))
+                                     footer = ViewOf(UC, "gcOrderList").Columns("NetInvAmt").SummaryText
+                                 End Sub)
+        Assert.Equal(expected, footer)
+    End Sub
+
+    ' UTF > UTF Matching Edit: Save pressed twice before any search asks twice for a row to be chosen.
+    <Fact>
+    Public Sub UtfMatchingEditSavedTwiceBeforeASearchAsksForARowEachTime()
+        SignIn()
+        Dim ucUTFMatchEdit As New ObreRo.UcUTFMatchingEdit
+        Dim asked As String() = Nothing
+        OpenTab(ucUTFMatchEdit, "UTF Matching Edit", Sub()
+                                                         Messages.Clear()
+                                                         Press(ucUTFMatchEdit, "BtnSave")
+                                                         Press(ucUTFMatchEdit, "BtnSave")
+                                                         asked = Messages.ToArray()
+                                                     End Sub)
+        Assert.Equal({"No Data Selected!", "No Data Selected!"}, asked)
     End Sub
 
     ' UTF > UTF Matching: the counterparty list names the fund houses of the approved orders (each
@@ -423,6 +500,43 @@ Public Class UtfScreensTests
         Dim matched = StoreRows("FoUTFPositionTrn", "qUTFOrderID = 'UTFR5-01'")
         Assert.All(matched, Sub(r) Assert.Equal("F", CStr(r("Uploaded"))))
         Assert.Equal(300.13D, CDec(matched.Single(Function(r) CStr(r("qUTFTrnID")) = "UTFR5T1")("TranUnit")))
+    End Sub
+
+    ' UTF > UTF Matching Retail: a value date with no trades lists none, with zero totals; the order's
+    ' own value date lists its trades again.
+    <Fact>
+    Public Sub UtfMatchingRetailListsTheTradesAgainAfterADateWithNone()
+        SignIn()
+        ' An order of its own, like UTFR5-01 (which another test matches).
+        Dim order As String = "UTFR6-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim trades As DataTable = AppServer.Store.Table("FoUTFPositionTrn")
+        For Each id As String In {"UTFR5T1", "UTFR5T2"}
+            Dim trade As DataRow = trades.NewRow()
+            trade.ItemArray = trades.Select("qUTFTrnID = '" & id & "'")(0).ItemArray
+            trade("qUTFTrnID") = order & id.Substring(5)
+            trade("qUTFOrderID") = order
+            trade("Uploaded") = "A"
+            trades.Rows.Add(trade)
+        Next
+        Dim ucMatchingRetail As New ObreRo.UcUTFMatchingNew
+        Dim emptyUnits As Decimal = -1, relisted As List(Of String) = Nothing
+        OpenTab(ucMatchingRetail, "UTF Matching Retail", Sub()
+                                                             Find(Of FendarenControls.FendarenLookUpEdit)(ucMatchingRetail, "cmbCPCode").SetMyValue("FH5R")
+                                                             WhenShown(Of ObreRo.FormUTFFoTrnListing)(Sub(f)
+                                                                                                          Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
+                                                                                                          CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf(order)
+                                                                                                          Press(f, "btnEdit")
+                                                                                                      End Sub)
+                                                             Press(ucMatchingRetail, "btnSearch")
+                                                             Dim valueDate = Find(Of DevExpress.XtraEditors.DateEdit)(ucMatchingRetail, "dtpValueDate")
+                                                             Dim orderDate As Date = CDate(valueDate.EditValue)
+                                                             valueDate.EditValue = orderDate.AddDays(1)
+                                                             emptyUnits = Find(Of DevExpress.XtraEditors.CalcEdit)(ucMatchingRetail, "calcSumUnits").Value
+                                                             valueDate.EditValue = orderDate
+                                                             relisted = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(ucMatchingRetail, "Grid_Data"), "qUTFTrnID")
+                                                         End Sub)
+        Assert.Equal(0D, emptyUnits)
+        Assert.Equal({order & "T1", order & "T2"}, relisted.OrderBy(Function(x) x).ToArray())
     End Sub
 
 End Class
