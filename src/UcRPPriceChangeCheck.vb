@@ -10,7 +10,6 @@ Imports DevExpress.XtraGrid.Columns
 Imports System.Resources
 
 Public Class UcRPPriceChangeCheck
-    Dim Excel2 As Excel.Application
     Dim dt As DsProGenBo.pPriceChangeCheckDataTable = New DsProGenBo.pPriceChangeCheckDataTable
     Dim dtt As DsProGenBo.pGetLimitPercentageDataTable = New DsProGenBo.pGetLimitPercentageDataTable
     Dim UTFlag As Short = 1

@@ -11,7 +11,6 @@ Imports DevExpress.XtraEditors
 ''' </summary>
 Public Class UcRUPExportFile
 
-    Dim Excel2 As Excel.Application
 
     Private sPath As String
     ''' <summary>
@@ -541,17 +540,10 @@ Public Class UcRUPExportFile
                 End If
             End If
 
-            dtUpricingForeign.Clear()
-            dtUPricing.Clear()
-            dtUCRCA.Clear()
-
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
-            dtUpricingForeign.Clear()
-            dtUPricing.Clear()
-            dtUCRCA.Clear()
         Finally
             dtUpricingForeign.Clear()
             dtUPricing.Clear()
