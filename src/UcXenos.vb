@@ -94,8 +94,7 @@ Public Class UcXenos
     Private Sub BtnImportBatch1_Click(sender As Object, e As EventArgs) Handles BtnImportBatch1.Click
         Try
             ' Any wait form left open is closed before a new one is shown. If the import throws,
-            ' the catch does not close the wait form, and the next click's first CloseForm clears
-            ' it.
+            ' the catch closes the wait form.
             SplashScreenManager.CloseForm(False)
             SplashScreenManager.ShowForm(Me, GetType(FormProcessing), True, True)
             SplashScreenManager.Default.SetWaitFormCaption("Xenos Integration")
@@ -109,6 +108,7 @@ Public Class UcXenos
             LoadGridException()
             XtraMessageBox.Show("Import Process Completed", MYLanguage.Str_Completed, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -128,6 +128,7 @@ Public Class UcXenos
             LoadGridException()
             XtraMessageBox.Show("Import Process Completed", MYLanguage.Str_Completed, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -147,6 +148,7 @@ Public Class UcXenos
             LoadGridException()
             XtraMessageBox.Show("Import Process Completed", MYLanguage.Str_Completed, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -172,10 +174,10 @@ Public Class UcXenos
             DT = GridException.DataSource
 
             ' This reapplies the same sign rules to every row, not only edited ones, before
-            ' validation. The code here is compared untrimmed, unlike the cell handler, so a
-            ' padded code matches neither case and keeps its signs.
+            ' validation. The code here is compared trimmed, like the cell handler, so a
+            ' padded code still matches its case.
             For i As Integer = 0 To DT.Rows.Count - 1
-                Select Case DT(i)("qTrnCode")
+                Select Case DT(i)("qTrnCode").ToString.Trim
                     Case "SP", "BP", "TP"
                         DT(i).UnitFaceValue = System.Math.Abs(DT(i).UnitFaceValue)
                         DT(i).GrossProceed = -System.Math.Abs(DT(i).GrossProceed)
@@ -251,8 +253,9 @@ Public Class UcXenos
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
-            Dim F As New FormCTMMapFundList
-            F.ShowDialog()
+            Using F As New FormCTMMapFundList
+                F.ShowDialog()
+            End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
