@@ -138,6 +138,7 @@ Public Class XtraReport1 : Inherits XtraReport
                 With sw
                     .Write(sSQL)
                     .Flush()
+                    .BaseStream.Position = 0
                     Me.LoadLayout(sw.BaseStream)
                 End With
             End Using
