@@ -910,7 +910,7 @@ Partial Class UcRCBoCashPlacement
         Me.GvFinancialInstitution.AppearanceHeader.Options.UseFont = True
         Me.GvFinancialInstitution.Caption = "GvFinancialInstitution"
         Me.GvFinancialInstitution.FieldName = "qCPCode"
-        Me.GvFinancialInstitution.FieldNameSortGroup = "qFundCode"
+        Me.GvFinancialInstitution.FieldNameSortGroup = "qCPCode"
         Me.GvFinancialInstitution.MinWidth = 120
         Me.GvFinancialInstitution.Name = "GvFinancialInstitution"
         Me.GvFinancialInstitution.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
