@@ -393,8 +393,14 @@ Partial Public Class UcRPCashCapitalTrn
             End Using
 
         Catch ex As Exception
-            ' On failure the message is shown and the Excel application reference is released.
+            ' On failure the message is shown, Excel is quit without saving and the Excel
+            ' application reference is released.
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Try
+                xlsApp.DisplayAlerts = False
+                xlsApp.Quit()
+            Catch
+            End Try
             releaseObject(xlsApp)
         End Try
     End Sub
