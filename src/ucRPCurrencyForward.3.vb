@@ -263,9 +263,8 @@ Partial Public Class UcRPCurrencyForward
     ' to handle event when text/value is changed in textbox	
     Private Sub CalcFwdPointBnk_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcFwdPointBnk.LostFocus, CalcExRateBnk.EditValueChanged, CalcExRateBnk.LostFocus, CalcCloseRefPrice.LostFocus
 
-        ' Only events from CalcExRateBnk and CalcCloseRefPrice recalculate anything.
-        ' CalcFwdPointBnk losing focus reaches this handler but passes the name check without
-        ' doing any work.
+        ' Events from CalcFwdPointBnk, CalcExRateBnk and CalcCloseRefPrice all recalculate
+        ' the settled amounts.
         Try
 
             Dim dblDefaultWSProfit As Double = 0
@@ -276,7 +275,7 @@ Partial Public Class UcRPCurrencyForward
             decNewFwdRate = 0
             decNewSettledAmt = 0
             ' to check whether changed value is insert into ExchRateBnk
-            If sender.name = "CalcExRateBnk" Or sender.name = "CalcCloseRefPrice" Then
+            If sender.name = "CalcExRateBnk" Or sender.name = "CalcCloseRefPrice" Or sender.name = "CalcFwdPointBnk" Then
                 'for ExchRateBnk
                 If (cmbCurrPair.Text <> "" And cmbHedgeCurr.Text <> "") Then
                     ' The hedge currency is compared with this part of the pair. A match uses
@@ -293,15 +292,15 @@ Partial Public Class UcRPCurrencyForward
                                     ' previous SettledAmt.
                                     If .GetRowCellValue(iRow, "DEV_FaceValue") <> 0 Then
                                         If cmbHedgeCurr.Text = sHedgeCurr Then
-                                            ' sender.Value is the rate from whichever control
-                                            ' raised the event. Example: client point 0.0050 +
+                                            ' CalcExRateBnk.Value is the bank exchange rate.
+                                            ' Example: client point 0.0050 +
                                             ' rate 1.3500 = 1.3550, rounded to 8 places away from
                                             ' zero.
-                                            decNewFwdRate = Math.Round(.GetRowCellValue(iRow, "DEV_ForwardPointClient") + sender.Value, 8, MidpointRounding.AwayFromZero)
+                                            decNewFwdRate = Math.Round(.GetRowCellValue(iRow, "DEV_ForwardPointClient") + CalcExRateBnk.Value, 8, MidpointRounding.AwayFromZero)
                                             ' Example: (1.3550 - 1.3500) * 1,000,000 = 5,000, then
                                             ' rounded in the settled currency's precision.
                                             dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((decNewFwdRate - .GetRowCellValue(iRow, "fRefPrice")) * .GetRowCellValue(iRow, "DEV_FaceValue"), cmbSettledCurr.EditValue)
-                                            decNewSettledAmt = Math.Round(CalcFwdPointBnk.Value + sender.Value, 8, MidpointRounding.AwayFromZero)
+                                            decNewSettledAmt = Math.Round(CalcFwdPointBnk.Value + CalcExRateBnk.Value, 8, MidpointRounding.AwayFromZero)
                                             ' The order-level default uses the bank forward point,
                                             ' the list WS price and the order total face value.
                                             ' Example: (0.0050 + 1.3500 - 1.3480) * 2,000,000 =
@@ -314,11 +313,11 @@ Partial Public Class UcRPCurrencyForward
                                             ' pair, rates are inverted before use. Unlike the
                                             ' direct branch, this sum is not rounded to 8 places.
                                             ' Example: 0.002 + 1 / 1.25 = 0.802.
-                                            decNewFwdRate = .GetRowCellValue(iRow, "DEV_ForwardPointClient") + (1 / sender.Value)
+                                            decNewFwdRate = .GetRowCellValue(iRow, "DEV_ForwardPointClient") + (1 / CalcExRateBnk.Value)
                                             ' Example: (0.802 - 1 / 1.26) * 1,000,000 ≈ 8,349.21
                                             ' before currency rounding.
                                             dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((decNewFwdRate - (1 / .GetRowCellValue(iRow, "fRefPrice"))) * .GetRowCellValue(iRow, "DEV_FaceValue"), cmbSettledCurr.EditValue)
-                                            decNewSettledAmt = CalcFwdPointBnk.Value + (1 / sender.Value)
+                                            decNewSettledAmt = CalcFwdPointBnk.Value + (1 / CalcExRateBnk.Value)
                                             dblDefaultSettleAmt = FendarenServices.UtilityService.CurrencyRound(Convert.ToDouble((decNewSettledAmt - (1 / CalcListWSPrice.Value)) * CalcTotalAmt.Value), cmbSettledCurr.EditValue)
                                         End If
 
