@@ -221,7 +221,7 @@ Partial Public Class UcRPDEVDealEntryScr
                     L_dTradeDate = dtpTradeDate.EditValue
                     sCP = GetValue(v_sDerType, "CP").EditValue
 
-                    sCondition = "And C.DEV_qDerType='D" & v_sDerType & "' And A.TradeDate>='" & L_dTradeDate & "' And ReversalFlag<>1 "
+                    sCondition = "And C.DEV_qDerType='D" & v_sDerType & "' And A.TradeDate>='" & L_dTradeDate.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' And ReversalFlag<>1 "
                     sCondition += IIf(Len(L_sFund) > 0, "And A.qFundCode='" & Replace(L_sFund, "'", "''") & "' ", "").ToString
                     sCondition += IIf(Len(L_sSecCode) > 0, "And A.qStockCode='" & Replace(L_sSecCode, "'", "''") & "' ", "").ToString
                     sCondition += IIf(Len(L_sTrnCode) > 0, "And A.qTrnCode='" & Replace(L_sTrnCode, "'", "''") & "' ", "").ToString
