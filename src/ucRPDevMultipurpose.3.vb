@@ -203,7 +203,7 @@ Partial Public Class ucRPDevMultipurpose
                             dr("qStockCode") = cmbStockCode.EditValue
                             dr("ExchgRateSF") = DTDevMP(i)("ExchgRateSF")
                             dr("MaturityDate") = dtpMaturityDate.DateTime
-                            dr("TradeDate") = dtpAccDate.DateTime
+                            dr("TradeDate") = dtpTradeDate.DateTime
                             dr("AccDate") = dtpAccDate.DateTime
                             dr("PayDate") = dtpValueDate.DateTime
                             dr("UnitFaceValue") = CDbl(DTDevMP(i)("UnitFaceValue"))
