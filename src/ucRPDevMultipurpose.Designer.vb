@@ -1132,7 +1132,7 @@ Partial Public Class ucRPDevMultipurpose
         Me.gccExpenses.FieldName = "OtherFee"
         Me.gccExpenses.MinWidth = 21
         Me.gccExpenses.Name = "gccExpenses"
-        Me.gccExpenses.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Expenses", "{0:n}")})
+        Me.gccExpenses.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "OtherFee", "{0:n}")})
         Me.gccExpenses.Visible = True
         Me.gccExpenses.VisibleIndex = 5
         Me.gccExpenses.Width = 81
