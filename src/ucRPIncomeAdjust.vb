@@ -112,7 +112,9 @@ Partial Public Class UcRPIncomeAdj
     End Sub
 
     Private Sub txtDividendTax_GotFocus(sender As Object, e As EventArgs) Handles txtDividendTax.GotFocus
-        cFrietTax = CDbl(txtDividendTax.Text)
+        If txtDividendTax.Text <> "" Then
+            cFrietTax = CDbl(txtDividendTax.Text)
+        End If
     End Sub
 
     Private Sub txtDividendTax_Validating(sender As Object, e As CancelEventArgs) Handles txtDividendTax.Validating
@@ -140,7 +142,7 @@ Partial Public Class UcRPIncomeAdj
         Dim dGrossTotal As Double
         Dim dOtherC As Double
         Dim dTax As Double
-        Dim dIncPur As Double
+        Dim dIncPur As Double = CDbl(txtSCIncPur.Text)
         Dim dNet As Double
         Dim dDivRate As Double
         If txtGrossDividend.Text <> "" Then
@@ -172,7 +174,7 @@ Partial Public Class UcRPIncomeAdj
         txtFCTaxExempGrossProceed.Text = Math.Round(dTaxExeDiv * c_dSCToFC, 2)
         txtFCOtherCharges.Text = Math.Round(dOtherC * c_dSCToFC, 2)
         txtFCTaxAmount.Text = Math.Round(dTax * c_dSCToFC, 2)
-        txtFCIncPur.Text = Math.Round(dIncPur * c_dSCToFC)
+        txtFCIncPur.Text = Math.Round(dIncPur * c_dSCToFC, 2)
         txtFCGrossProceed.Text = Math.Round(CDbl(txtSCGrossProceed.Text) * c_dSCToFC, 2)
         If CDbl(txtFCNetProceed.Text) <> 0 Then
             txtFCNetProceed.Text = Math.Round(CDbl(txtSCNetProceed.Text) * c_dSCToFC, 2)
@@ -190,6 +192,7 @@ Partial Public Class UcRPIncomeAdj
         ' rounding rather than the SC figures computed above.
         txtSCTaxGrossProceed.Text = Math.Round(CDbl(txtFCTaxGrossProceed.Text) * c_dFCToSC, 2)
         txtSCTaxExempGrossProceed.Text = Math.Round(CDbl(txtFCTaxExempGrossProceed.Text) * c_dFCToSC, 2)
+        txtFCNetProceed.Text = Math.Round(dNet * c_dSCToFC, 2)
         txtSCNetProceed.Text = Math.Round(CDbl(txtFCNetProceed.Text) * c_dFCToSC, 2)
         txtSCOtherCharges.Text = Math.Round(CDbl(txtFCOtherCharges.Text) * c_dFCToSC, 2)
         txtSCTaxAmount.Text = Math.Round(CDbl(txtFCTaxAmount.Text) * c_dFCToSC, 2)
@@ -227,6 +230,7 @@ Partial Public Class UcRPIncomeAdj
                             ShowSplit(7)
                         ElseIf c_Holding < CDbl(txtCummFV.Text) Or CDbl(txtCummFV.Text) = 0 Then
                             MsgBox("Holding value must be between 0.01 and " & c_Holding)
+                            txtCummFV.Text = Math.Round(c_Holding, 4)
                             Exit Sub
                         End If
                     End If
@@ -415,8 +419,8 @@ Partial Public Class UcRPIncomeAdj
         dTranPreAcq = Math.Round(c_TranPreAcq, 2)
         dTranFXGnl = Math.Round(c_TranFXGnl, 2)
         dTranSCControl = Math.Round(c_TranSCControl, 2)
-        c_TranAmortAccre = Math.Round(c_TranAmortAccre, 2)
-        c_TranEspenses = Math.Round(c_TranEspenses, 2)
+        dTranAmortAccre = Math.Round(c_TranAmortAccre, 2)
+        dTranEspenses = Math.Round(c_TranEspenses, 2)
         If cas = 1 Then
             txtGrossDividend.Text = c_GrossDiv
             txtTaxExemp.Text = c_TaxExeDiv
