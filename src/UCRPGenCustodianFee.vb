@@ -371,7 +371,9 @@ Public Class UCRPGenCustodianFee
                 DevExpress.XtraEditors.XtraMessageBox.Show("End of day integration for OnePortfolio and UWealth is in process, cannot proceed at this time.", "Cannot Proceed", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
         End Try
     End Sub
 

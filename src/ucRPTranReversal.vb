@@ -329,7 +329,9 @@ Public Class UcRPTranReversal
       End If
 
     Catch ex As Exception
-
+      If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+        Throw
+      End If
     End Try
 
   End Sub
