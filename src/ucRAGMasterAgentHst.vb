@@ -67,6 +67,7 @@ Public Class UcRAGMasterAgentHst
             End If
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ' A True result from the policy means the exception is rethrown to the caller.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
@@ -230,6 +231,7 @@ Public Class UcRAGMasterAgentHst
 
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
         Try
+            If Grid_View.FocusedRowHandle < 0 Then Exit Sub
             Dim FMaster As New FormRAGMasterAgentHst
 
             FMaster.setCode(CDate(CStr(Grid_View.GetFocusedRowCellValue("HistoryDate"))), Grid_View.GetFocusedRowCellValue("qAgentCode"), Grid_View.GetFocusedRowCellValue("qSubAgentCode"), Grid_View.GetFocusedRowCellValue("qCommAssetClass"), Grid_View.GetFocusedRowCellValue("FundCommCat"))
