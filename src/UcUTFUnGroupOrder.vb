@@ -113,14 +113,15 @@ Public Class UcUTFUnGroupOrder
             ' A blank trade date makes CDate throw. The Catch below still closes the wait form.
             Dim v_dtValueDate As Date = CDate(dtpTradeDate.EditValue)
             ' A blank combo becomes the "%%" wildcard, the same key as the ALL rows added in
-            ' LoadCmb. cmbCPCode is passed as it stands.
+            ' LoadCmb.
             Dim v_qStockCode As String = IIf(cmbStockCode.EditValue = "", "%%", cmbStockCode.EditValue)
             Dim v_qFundCoID As String = IIf(cmbFundCoID.EditValue = "", "%%", cmbFundCoID.EditValue)
             Dim v_qUTFProcessGrpID As String = IIf(cmbUTFProcessGrpID.EditValue = "", "%%", cmbUTFProcessGrpID.EditValue)
+            Dim v_qCPCode As String = IIf(cmbCPCode.EditValue = "", "%%", cmbCPCode.EditValue)
 
             DT = FendarenServices.RadarUTFService.GetUTFOrderByFundHouseNTradeDt(
                 v_dtValueDate,
-                cmbCPCode.EditValue,
+                v_qCPCode,
                 dtBizDate,
                 v_qStockCode,
                 1,

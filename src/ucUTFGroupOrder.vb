@@ -96,9 +96,10 @@ Public Class UcUTFGroupOrder
             Dim v_sStockCode As String = IIf(cmbStockCode.EditValue = "", "%%", cmbStockCode.EditValue)
             Dim v_sFundCoID As String = IIf(cmbFundCoID.EditValue = "", "%%", cmbFundCoID.EditValue)
             Dim v_sUTFProcessGrpID As String = IIf(cmbUTFProcessGrpID.EditValue = "", "%%", cmbUTFProcessGrpID.EditValue)
+            Dim v_sCPCode As String = IIf(cmbCPCode.EditValue = "", "%%", cmbCPCode.EditValue)
 
             'Retrieve data from FoUTFPositionTrn that match the search criteria
-            DT = FendarenServices.RadarUTFService.GetUTFOrderByFundHouseNTradeDt(dtpTradeDate.EditValue, cmbCPCode.EditValue, dtBizDate, v_sStockCode, -1, v_sFundCoID, "", "%%", v_sUTFProcessGrpID)
+            DT = FendarenServices.RadarUTFService.GetUTFOrderByFundHouseNTradeDt(dtpTradeDate.EditValue, v_sCPCode, dtBizDate, v_sStockCode, -1, v_sFundCoID, "", "%%", v_sUTFProcessGrpID)
 
             Grid_Data.DataSource = DT
             GridView.BestFitColumns()
