@@ -386,6 +386,35 @@ Public Class DerivativeDealScreensTests
         Assert.Equal({"DDSF1:600:-612", "DDSF2:400:-408"}, sent.Select(Function(r) CStr(r("qFundCode")) & ":" & CDbl(r("UnitFaceValue")) & ":" & CDbl(r("SCGrossProceed"))).OrderBy(Function(x) x).ToArray())
         Assert.Equal("", CStr(stockAfter))
     End Sub
+    ' PORTFOLIO > Derivative Structure Product Screen: 500 units at 2 with other fees of 1%, traded the day before the
+    ' accounting date, allocated in full to one fund: the fee column's footer totals its fee, and the deal row sent
+    ' carries the trade date entered.
+    <Fact>
+    Public Sub DerivativeStructureProductDealKeepsItsTradeDateAndTotalsItsFees()
+        SignIn()
+        Dim uc As New ObreRo.ucRPDevMultipurpose
+        Dim traded As Date, feeTotal As String = Nothing
+        OpenTab(uc, "Derivative Structure Product Screen", Sub()
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").EditValue = "DDSSP01"
+                                                               Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCPCode").EditValue = "BRK01"
+                                                               traded = Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtpAccDate").DateTime.Date.AddDays(-1)
+                                                               Find(Of DevExpress.XtraEditors.DateEdit)(uc, "dtpTradeDate").DateTime = traded
+                                                               Find(Of DevExpress.XtraEditors.TextEdit)(uc, "TxtPrice").EditValue = 2
+                                                               Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtUnit").EditValue = 500
+                                                               Find(Of DevExpress.XtraEditors.TextEdit)(uc, "txtOtherFeePerc").EditValue = 0.01
+                                                               Dim view = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcDevMP").MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+                                                               view.FocusedRowHandle = 0
+                                                               view.SetRowCellValue(0, "qFundCode", "DDSF1")
+                                                               view.SetRowCellValue(0, "UnitFaceValue", 500)
+                                                               feeTotal = uc.gccExpenses.SummaryText
+                                                               Answers.Enqueue(DialogResult.Yes)
+                                                               Press(uc, "BtnSave")
+                                                           End Sub)
+        Assert.Equal("10.00", feeTotal)
+        Assert.Equal({"Would you like to continue save?", "Done"}, Messages.ToArray())
+        Dim sent = AppServer.Store.Table("DevTable").Select("qStockCode = 'DDSSP01' AND qFundCode = 'DDSF1' AND UnitFaceValue = 500").Single()
+        Assert.Equal(traded, CDate(sent("TradeDate")).Date)
+    End Sub
     ' PORTFOLIO > Multi Purpose Corporate Exercise: Search without a stock lists nothing; with it each
     ' fund's holding is listed; a cost ratio of 0.4 on cost and new units of 1 for 4 held give each
     ' fund's cost moved, proceeds and new totals; Save posts them to the output stock, one a fund.

@@ -124,6 +124,43 @@ Public Class Jobs61CTests
         Assert.Equal("1", reversed("J61CINC02"))
     End Sub
 
+    ' PORTFOLIO > Income Adjustment: a USD dividend (rate 1.25) with no foreign net proceed stored and income purchased of 100
+    ' opened for edit; its gross rate set to 5 on its holding of 20,000 recomputes the net (900, 720 in USD) and keeps the income
+    ' purchased (80 in USD). Split, a holding above the 20,000 held is refused and the field goes back to it.
+    <Fact>
+    Public Sub IncomeAdjustmentRecomputesTheNetAtANewRateAndPutsBackARefusedHolding()
+        SignIn()
+        For Each name As String In {"BoAAAPositionTrn", "v_BoAAAPositionTrn"}
+            Dim table As DataTable = AppServer.Store.Table(name)
+            Dim row As DataRow = table.NewRow()
+            row.ItemArray = table.Select("qEventTrxID = 'GRIDINC002'")(0).ItemArray
+            row("qEventTrxID") = "J61CINC03" : row("TradeDate") = New Date(2026, 3, 9) : row("CummFV") = 20000
+            If name = "BoAAAPositionTrn" Then row("TranProceed") = 0 : row("TranBuyCapital") = 80 : row("VAT") = 100
+            table.Rows.Add(row)
+        Next
+        Dim uc As New UcRPIncomeAdj
+        Dim figures As String() = Nothing, holding As String = Nothing
+        Dim enter = Sub(name As String, text As String)
+                        Dim editor = Find(Of TextEdit)(uc, name)
+                        editor.Text = text
+                        GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, {New System.ComponentModel.CancelEventArgs()})
+                    End Sub
+        OpenTabCheckingLoad(uc, "Income Adjustment Screen",
+                            Sub()
+                                Find(Of DateEdit)(uc, "dtpTranDate").DateTime = New Date(2026, 3, 9)
+                                PickFromList(uc, "CmbProductType", "Equity", DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)
+                                Press(uc, "btnSaveSett")
+                                enter("txtGrossDividend", "5")
+                                figures = {"txtSCGrossProceed", "txtSCNetProceed", "txtFCNetProceed", "txtSCIncPur", "txtFCIncPur"}.Select(Function(n) Find(Of TextEdit)(uc, n).Text).ToArray()
+                                Press(uc, "btnSplit")
+                                enter("txtCummFV", "30000")
+                                holding = Find(Of TextEdit)(uc, "txtCummFV").Text
+                            End Sub)
+        Assert.Equal({"1000", "900", "720", "100", "80"}, figures)
+        Assert.Equal({"Holding value must be between 0.01 and 20000"}, Messages.ToArray())
+        Assert.Equal("20000", holding)
+    End Sub
+
     ' The sample dividend EVD0001 opened as a cash dividend (SI): other charges typed on a holding's row of the
     ' preview are taken off its net proceed.
     <Fact>

@@ -73,6 +73,31 @@ Public Class JoinedForwardScreensTests
         Assert.Equal(CDec(typedNegative), CDec(typedPositive))
     End Sub
 
+    ' Leaving the bank forward point recalculates the settled amount: 0.01 more on a face value moves it by face x 0.01.
+    <Fact>
+    Public Sub ForwardAllocationBankForwardPointLeftRecalculatesTheSettledAmount()
+        SignIn()
+        Dim uc As New UcRPCurrencyForward
+        Dim before As Object = Nothing, after As Object = Nothing, face As Object = Nothing
+        OpenTab(uc, "Currency Forward Allocation", Sub()
+                                                       WhenShown(Of FormCurrencyFwdHolding)(Sub(dialog)
+                                                                                                Dim grid As GridControl = Find(Of GridControl)(dialog, "Grid_Data")
+                                                                                                Focus(grid, ListedIn(grid, "qMasterID").IndexOf("FWDMSTJ1"))
+                                                                                                Press(dialog, "BtnOK")
+                                                                                            End Sub)
+                                                       Press(uc, "btnListHolding")
+                                                       uc.CalcExRateBnk.Value = 4.5D
+                                                       uc.GridView1.SetRowCellValue(0, "DEV_FaceValue", 1000D)
+                                                       before = uc.GridView1.GetRowCellValue(0, "SettledAmt")
+                                                       face = uc.GridView1.GetRowCellValue(0, "DEV_FaceValue")
+                                                       uc.CalcFwdPointBnk.Value = 0.01D
+                                                       GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CalcFwdPointBnk, {EventArgs.Empty})
+                                                       after = uc.GridView1.GetRowCellValue(0, "SettledAmt")
+                                                   End Sub)
+        Assert.NotEqual(0D, CDec(face))
+        Assert.Equal(CDec(before) + CDec(face) * 0.01D, CDec(after))
+    End Sub
+
     <Fact>
     Public Sub ForwardDealEntryEditLoadsThePickedCloseWithItsFaceValueTurned()
         SignIn()

@@ -124,6 +124,30 @@ Public Class LookUpAndEventScreensTests
         Assert.Empty(Messages)
     End Sub
 
+    ' On a machine whose dates read day first, Search from 2 March 2026 lists the deal traded that day,
+    ' not the one of 20 February as well.
+    <Fact>
+    Public Sub DerivativeDealEntrySearchOnADayFirstMachineListsTheDealsSinceTheTradeDate()
+        SignIn()
+        Dim uc As New UcRPDEVDealEntryScr
+        Dim found As List(Of String) = Nothing
+        OpenTab(uc, "Derivative Deal Entry Screen", Sub()
+                                                        Pick(uc, "cmbFundCode", "FUND01")
+                                                        Find(Of RadioGroup)(uc, "RadioCFTrnCode").EditValue = "DO"
+                                                        Pick(uc, "cmbCFStockCode", "FKLI2609")
+                                                        Find(Of DateEdit)(uc, "dtpTradeDate").EditValue = New Date(2026, 3, 2)
+                                                        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                                                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                                                        Try
+                                                            Press(uc, "btnCFSearch")
+                                                        Finally
+                                                            Threading.Thread.CurrentThread.CurrentCulture = culture
+                                                        End Try
+                                                        found = Rows(Find(Of GridControl)(uc, "grdMain")).Select(Function(r) CStr(r("qEventTrxID"))).ToList()
+                                                    End Sub)
+        Assert.Equal({"DEVTRX00000001"}, found)
+    End Sub
+
     ' The derivative event screen's Set Underlying dialog (FormDevEvtNUnderlyingSdf, created as
     ' UcRPDEVEventMngt's btnSetUL creates it): the underlying and its currency picked on the
     ' underlying's tab are saved for the structured product.

@@ -110,6 +110,26 @@ Public Class ScreensOfPiece3TransactionTests
     End Sub
 
     <Fact>
+    Public Sub TransactionReversalTellsWhyTheTickedSettlementCouldNotBeReversed()
+        SignIn()
+        Dim oUC As New UcRPTranReversal
+        OpenTabCheckingLoad(oUC, "Transaction Reversal Screen", Sub()
+                                                    Dim grid As GridControl = Find(Of GridControl)(oUC, "gcTranList")
+                                                    Find(Of DateEdit)(oUC, "dtpTranDate").DateTime = #12/1/2026#
+                                                    Pick(oUC, "cmbFundCode", "FUND04")
+                                                    Pick(oUC, "cmbStockCode", "5347")
+                                                    Press(oUC, "btnListTran")
+                                                    CType(grid.DataSource, DataTable).DataSet.Tables(1).Select("qSettleID = 'STLR0001'")(0)("Selection") = True
+                                                    ' No reversal date: the settlement is not reversed, and the user is told so.
+                                                    Find(Of DateEdit)(oUC, "dtpReversalDate").EditValue = Nothing
+                                                    Messages.Clear()
+                                                    Answers.Enqueue(DialogResult.Yes)
+                                                    Press(oUC, "btnRevSett")
+                                                    Assert.Contains(Messages, Function(m) m.StartsWith("Conversion from string """" to type 'Date'"))
+                                                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CashReservationRefusesADatePastAndSavesAndListsTheReservation()
         SignIn()
         Dim oUC As New UCRPCashReservation

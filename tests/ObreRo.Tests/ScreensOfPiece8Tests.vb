@@ -158,6 +158,19 @@ Public Class ScreensOfPiece8Tests
     End Sub
 
     <Fact>
+    Public Sub AgentPairEditOnAnEmptyListRaisesNoError()
+        SignIn()
+        Dim ucTemp As New UcRAGMasterAgentHst
+        Tab(ucTemp, "Agent Pair", Sub()
+                                      Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "CmbAgentCommCat").SetMyValue("NOSUCHCAT")
+                                      Press(ucTemp, "btnList")
+                                      Assert.Empty(ListedIn(Find(Of GridControl)(ucTemp, "Grid_Data"), "qAgentCode"))
+                                      Click(ucTemp, "BtnEdit")
+                                      Assert.Empty(Messages)
+                                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AgentListingSearchesOneAgentWithItsHistory()
         SignIn()
         Dim ucTemp As New UcRAGAgentListing
@@ -404,6 +417,21 @@ Public Class ScreensOfPiece8Tests
         Assert.Equal(-5000D, Convert.ToDecimal(stored("GrossProceed")))
         Assert.Equal(-5010D, Convert.ToDecimal(stored("NetProceed")))
         Assert.Equal(500D, Convert.ToDecimal(stored("UnitFaceValue")))
+    End Sub
+
+    <Fact>
+    Public Sub XenosSaveFixesTurnsTheSignsOfAPaddedCode()
+        SignIn()
+        AppServer.Store.Insert("FoAAATransactionTrn", "qUniqueRef", "XTR8002", "qTrnCode", "TS ", "qFundCode", "FUND01", "qStockCode", "1155", "UploadFlag", "EXC", "UnitFaceValue", 300, "GrossProceed", -3000, "NetProceed", -2990)
+        Try
+            Dim ucTemp As New UcXenos
+            Tab(ucTemp, "Xenos Integration", Sub() Press(ucTemp, "BtnSaveFixes"))
+            ' A sale stored with its code padded is saved with the signs of a sale.
+            Dim stored As DataRow = StoreRows("FoAAATransactionTrn").Single(Function(r) Convert.ToString(r("qUniqueRef")) = "XTR8002")
+            Assert.Equal({-300D, 3000D, 2990D}, {"UnitFaceValue", "GrossProceed", "NetProceed"}.Select(Function(c) Convert.ToDecimal(stored(c))).ToArray())
+        Finally
+            AppServer.Store.Delete("FoAAATransactionTrn", "qUniqueRef", "XTR8002")
+        End Try
     End Sub
 
     ' ---- Agency: month end ----

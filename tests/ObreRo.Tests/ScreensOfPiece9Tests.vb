@@ -770,6 +770,27 @@ Public Class ScreensOfPiece9Tests
     End Sub
 
     <Fact>
+    Public Sub UtfOrderGroupingAndUnGroupSearchedWithNoFundHouseListEveryFundHousesOrders()
+        SignIn()
+        ' The fund house is left empty, as each screen opens.
+        Dim grouping As New ObreRo.UcUTFGroupOrder, unGroup As New ObreRo.UcUTFUnGroupOrder
+        Dim groupListed As String() = Nothing, unGroupListed As String() = Nothing
+        Dim listed = Function(screen As Control) CType(Find(Of DevExpress.XtraGrid.GridControl)(screen, "Grid_Data").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qUTFTrnID"))).ToArray()
+        OpenTab(grouping, "UTF Order - Grouping", Sub()
+                                                      Find(Of DateEdit)(grouping, "dtpTradeDate").EditValue = New Date(2031, 6, 12)
+                                                      Press(grouping, "btnSearch")
+                                                      groupListed = listed(grouping)
+                                                  End Sub)
+        OpenTab(unGroup, "UTF Order - UnGroup", Sub()
+                                                    Find(Of DateEdit)(unGroup, "dtpTradeDate").EditValue = New Date(2031, 6, 11)
+                                                    Press(unGroup, "btnSearch")
+                                                    unGroupListed = listed(unGroup)
+                                                End Sub)
+        Assert.Contains("UTFGR9204", groupListed)
+        Assert.Contains("UTFUG9103", unGroupListed)
+    End Sub
+
+    <Fact>
     Public Sub UtfCorporateEventLoadsTheDeclaredEventChosenPreviewsTheHoldingsAfterItAndBooksThem()
         SignIn()
         Dim ucUTFCorpEvt As New ObreRo.UcUTFCorporateEvt
