@@ -396,11 +396,10 @@ Partial Public Class UcRPCashCapitalTrn
             ' On failure the message is shown, Excel is quit without saving and the Excel
             ' application reference is released.
             MsgBox(ex.Message, MsgBoxStyle.Critical)
-            Try
+            If xlsApp IsNot Nothing Then
                 xlsApp.DisplayAlerts = False
                 xlsApp.Quit()
-            Catch
-            End Try
+            End If
             releaseObject(xlsApp)
         End Try
     End Sub

@@ -197,7 +197,6 @@ Partial Public Class UcRPIncomeAdj
         txtSCOtherCharges.Text = Math.Round(CDbl(txtFCOtherCharges.Text) * c_dFCToSC, 2)
         txtSCTaxAmount.Text = Math.Round(CDbl(txtFCTaxAmount.Text) * c_dFCToSC, 2)
 
-        txtFCNetProceed.Text = Math.Round(dNet * c_dSCToFC, 2)
         ' The SC control entry is always the negated net, rounded as Decimal. A net of 450.00
         ' posts -450.00.
         dTranSCControl = Math.Round(CDec(dNet), 2) * -1
