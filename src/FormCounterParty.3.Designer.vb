@@ -1,4 +1,0 @@
-Partial Class FormCounterParty
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class FormOnePortFolioMain
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class

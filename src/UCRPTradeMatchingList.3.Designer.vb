@@ -1,4 +1,0 @@
-Partial Class UCRPTradeMatchingList
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class UcRUPProcUnitPricing
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class UcRPBNDBatchUpload
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class UcRPCashCapitalTrn
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class UcRPDEVDealEntryScr
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

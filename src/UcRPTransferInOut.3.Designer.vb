@@ -1,4 +1,0 @@
-Partial Class UcRPTransferInOut
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class UcUTFCorporateEvt
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

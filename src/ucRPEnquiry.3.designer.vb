@@ -1,4 +1,0 @@
-Partial Class UcRPEnquiry
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class
