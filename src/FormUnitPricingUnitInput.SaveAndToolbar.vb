@@ -33,7 +33,6 @@ Partial Public Class FormUnitPricingUnitInput
             boIDRow.DollarBonus = workSht.Cells(rowCnt, "J").value
             boIDRow.FlagUnitBonus = workSht.Cells(rowCnt, "K").value 'CheckIdentify
 
-            'CR-20170912-005
             If workSht.Cells(rowCnt, "L").value Is Nothing Then
                 boIDRow.FlagUnitOnly = False
             Else
@@ -278,7 +277,6 @@ Partial Public Class FormUnitPricingUnitInput
                         ' value date and settle date returns more than one.
                         UPInputDataTable.Rows(0).Delete()
                         UnitPricingService.UpdateBoAAAUPricingInputTrn(UPInputDataTable)
-                        'CR-20170912-005
                         MessageBox.Show(MYLanguage.Stc_TransactionDeleted, MYLanguage.Stt_Deleted, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                     ' Reloads at the deleted row's date, which may differ from the date picker.
@@ -330,7 +328,6 @@ Partial Public Class FormUnitPricingUnitInput
                         ' Only the first matching switch row is removed.
                         UPSwitchDataTable.Rows(0).Delete()
                         UnitPricingService.UpdateUnitPricingSwtichTrn(UPSwitchDataTable)
-                        'CR-20170912-005
                         MessageBox.Show(MYLanguage.Stc_TransactionDeleted, MYLanguage.Stt_Deleted, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                     Call FillGridSW(xDate)

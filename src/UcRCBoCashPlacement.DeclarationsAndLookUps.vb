@@ -114,8 +114,8 @@ Partial Public Class UcRCBoCashPlacement
     Public StrCmdCshValuation0 As String = ""
     Public StrCmdCshValuation1 As String = ""
     Public strImportDone As String = ""
-    Private m_SectionID As String = "" 'Ticket#20190926032805 - Batch Upload (Cash ) 
-    Public batchupload As Boolean = False 'Ticket#20190926032805 - Batch Upload (Cash ) 
+    Private m_SectionID As String = "" ' Batch Upload (Cash ) 
+    Public batchupload As Boolean = False ' Batch Upload (Cash ) 
 #End Region
 
 #Region "Cash Placement"

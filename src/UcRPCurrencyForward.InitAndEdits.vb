@@ -50,7 +50,6 @@ Partial Public Class UcRPCurrencyForward
             ' to load data to lookup component for lazy loading, set this to empty
             cmbFI.Properties.DataSource = Nothing
             cmbCurrPair.Properties.DataSource = Nothing
-            ' +++ SQL2008 Issue +++ [TTCOMP-141]
             txtDealer.Text = SecurityManager.CurrentUser.U_ID
 
         Catch ex As Exception
@@ -441,7 +440,6 @@ Partial Public Class UcRPCurrencyForward
         End If
     End Sub
     Private Function GetTotalAmt(ByVal DT As FoCurOrderTrnDataTable) As Double
-        ' +++ SQL2008 Issue +++ [TTCOMP-141]
         Dim iCountRow As Integer
         Dim dTotalAmt As Double = 0
 
@@ -454,7 +452,6 @@ Partial Public Class UcRPCurrencyForward
     End Function
 
     Private Function GetTotalAmtHolding(ByVal DT As DataTable) As Double
-        ' +++ SQL2008 Issue +++ [TTCOMP-141]
         Dim iCountRow As Integer
         Dim dTotalAmt As Double = 0
         dTotalAmt = 0

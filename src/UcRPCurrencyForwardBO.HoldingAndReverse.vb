@@ -122,8 +122,8 @@ Partial Public Class UcRPCurrencyForwardBO
             txtValCode.Enabled = False
             chkValCode.Enabled = False
 
-            chkDeliverFX.Enabled = True '#4274 Enable Cashflow deliver with FX - can check
-            chkDeliverFX.Checked = False '#4274
+            chkDeliverFX.Enabled = True ' Enable Cashflow deliver with FX - can check
+            chkDeliverFX.Checked = False
 
             txtOpenRefNo.Visible = True
             lblOpenRefNo.Visible = True

@@ -41,7 +41,7 @@ Partial Public Class UcUTFMatchingEdit
     End Sub
 
     Private Sub GridView_ValidatingEditor(ByVal sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridView.ValidatingEditor
-        'HM#83715 Only allow unit amount is within the fund unit rounding setting
+        ' Only allow unit amount is within the fund unit rounding setting
         Dim view As GridView = TryCast(sender, GridView)
         If view Is Nothing OrElse view.FocusedColumn Is Nothing OrElse view.FocusedColumn.FieldName <> "TranUnit" Then Exit Sub
 
