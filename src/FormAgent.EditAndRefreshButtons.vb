@@ -227,10 +227,10 @@ Partial Public Class FormAgent
     End Sub
 
     ''' <summary>
-    ''' Wired to DoubleClick despite its name. The view raises DoubleClick for any part of it, so
+    ''' The view raises DoubleClick for any part of it, so
     ''' the focused row is edited wherever the click landed.
     ''' </summary>
-    Private Sub gvAgentLicense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvAgentLicense.DoubleClick
+    Private Sub gvAgentLicense_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvAgentLicense.DoubleClick
         Try
             If gvAgentLicense.FocusedRowHandle > -1 Then
                 DTLicense = gcAgentLicense.DataSource
@@ -278,7 +278,7 @@ Partial Public Class FormAgent
     ''' Same steps as BtnEditLending_Click, including the "N/A" asset class and zero sharing rate on
     ''' every confirmed edit. Keep the two in step.
     ''' </summary>
-    Private Sub gvAgentLending_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvAgentLending.DoubleClick
+    Private Sub gvAgentLending_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvAgentLending.DoubleClick
         Try
             If gvAgentLending.FocusedRowHandle > -1 Then
                 DTLending = gcAgentLending.DataSource
@@ -317,7 +317,7 @@ Partial Public Class FormAgent
     ''' <summary>
     ''' Same steps as BtnEditOtherCode_Click. Keep the two in step.
     ''' </summary>
-    Private Sub gvAgentOthCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvAgentOthCode.DoubleClick
+    Private Sub gvAgentOthCode_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvAgentOthCode.DoubleClick
         Try
             If gvAgentOthCode.FocusedRowHandle > -1 Then
                 DTOtherCode = gcAgentOthCode.DataSource
@@ -354,7 +354,7 @@ Partial Public Class FormAgent
     ''' <summary>
     ''' Same steps as BtnEditBaseRate_Click. Keep the two in step.
     ''' </summary>
-    Private Sub gvSpecialRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvSpecialRate.DoubleClick
+    Private Sub gvSpecialRate_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvSpecialRate.DoubleClick
         Try
             If gvSpecialRate.FocusedRowHandle > -1 Then
                 DTSpecialRate = gcSpecialRate.DataSource

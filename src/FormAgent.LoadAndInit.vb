@@ -8,7 +8,7 @@ Imports FendarenControls
 Partial Public Class FormAgent
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub FormSDFAgent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAgent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 

@@ -210,7 +210,7 @@ Partial Public Class FormFundPrincipal
 
 #Region " Control "
 
-    Private Sub FormFundAmla_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormFundPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Initialize()
 

@@ -70,7 +70,7 @@ Partial Public Class UcRPUTFTransferInOut
         BtnSave.SuperTip = GetSuperTips(MainMdl.MYLanguage.Stt_Save, MainMdl.MYLanguage.Stc_Save)
 
     End Sub
-    Public Sub UcRPTransferInOut_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub UcRPUTFTransferInOut_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Init()
             ' The grid table is built once here. Adding the same column names a second time

@@ -119,7 +119,7 @@ Partial Public Class UcUTFCorporateEvt
     ''' <summary>
     ''' Sets live mode off before CheckStatus and InitUserControl run on first load.
     ''' </summary>
-    Private Sub UcRPCorpEvtDeclaration_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub UcUTFCorporateEvt_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
             bLiveMode = False
             CheckStatus()
