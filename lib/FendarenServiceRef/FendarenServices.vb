@@ -4,7 +4,7 @@ Imports System.ServiceModel.Channels
 
 ''' <summary>
 ''' The shared client of each service reference, reached as FendarenServices.NAME (or NAME where
-''' the file imports FendarenServiceRef). Each service adds its field in its own piece
+''' the file imports FendarenServiceRef). Each service adds its field in its own partial file
 ''' (FendarenServices.NAME.vb); InitWebServiceAddress points every such field at
 ''' BaseWebServiceAddress &amp; "NAME.svc", NAME being the field's name.
 ''' </summary>
