@@ -75,7 +75,7 @@ Public Module SqlEngine
         Dim stored As New HashSet(Of String)(Store.TableNames(), StringComparer.OrdinalIgnoreCase)
         Dim named As New List(Of String)
         For i As Integer = 0 To tokens.Count - 1
-            Dim name As String = NameOf_(tokens(i))
+            Dim name As String = TokenName(tokens(i))
             If name Is Nothing OrElse named.Contains(name, StringComparer.OrdinalIgnoreCase) Then Continue For
             If stored.Contains(name) Then
                 named.Add(Store.Table(name).TableName)
@@ -93,11 +93,11 @@ Public Module SqlEngine
                 For Each column In TypedColumns(name)
                     made(column.Key) = Declared(column.Value)
                 Next
-                Dim at As Integer = tokens.FindIndex(Function(t) String.Equals(NameOf_(t), name, StringComparison.OrdinalIgnoreCase))
+                Dim at As Integer = tokens.FindIndex(Function(t) String.Equals(TokenName(t), name, StringComparison.OrdinalIgnoreCase))
                 Dim open As Integer = NextCode(tokens, at)
                 If made.Count = 0 AndAlso String.Equals(PrevWord(tokens, at), "INTO", StringComparison.OrdinalIgnoreCase) AndAlso open >= 0 AndAlso tokens(open) = "(" Then
                     For j As Integer = open + 1 To Closing(tokens, open) - 1
-                        If NameOf_(tokens(j)) IsNot Nothing Then made(NameOf_(tokens(j))) = "VARTEXT"
+                        If TokenName(tokens(j)) IsNot Nothing Then made(TokenName(tokens(j))) = "VARTEXT"
                     Next
                 End If
                 If made.Count > 0 Then kinds(name) = made
@@ -109,12 +109,12 @@ Public Module SqlEngine
             If word = "INSERT" OrElse word = "UPDATE" OrElse word = "DELETE" Then
                 Dim j As Integer = NextCode(tokens, i)
                 If j >= 0 AndAlso (tokens(j).Equals("INTO", StringComparison.OrdinalIgnoreCase) OrElse tokens(j).Equals("FROM", StringComparison.OrdinalIgnoreCase)) Then j = NextCode(tokens, j)
-                If j >= 0 AndAlso NameOf_(tokens(j)) IsNot Nothing AndAlso kinds.ContainsKey(NameOf_(tokens(j))) Then changed.Add(NameOf_(tokens(j)))
+                If j >= 0 AndAlso TokenName(tokens(j)) IsNot Nothing AndAlso kinds.ContainsKey(TokenName(tokens(j))) Then changed.Add(TokenName(tokens(j)))
             End If
         Next
         Dim textColumns As New HashSet(Of String)(kinds.Values.SelectMany(Function(k) k.Where(Function(c) c.Value = "VARTEXT").Select(Function(c) c.Key)), StringComparer.OrdinalIgnoreCase)
         Dim aliases As Dictionary(Of String, String) = TableAliases(tokens, kinds.Keys)
-        Dim schema As Boolean = tokens.Any(Function(t) String.Equals(NameOf_(t), "INFORMATION_SCHEMA", StringComparison.OrdinalIgnoreCase))
+        Dim schema As Boolean = tokens.Any(Function(t) String.Equals(TokenName(t), "INFORMATION_SCHEMA", StringComparison.OrdinalIgnoreCase))
         If schema Then textColumns.UnionWith({"TABLE_NAME", "COLUMN_NAME", "DATA_TYPE"})
         Mapped(tokens, textColumns)
         Dim text As String = String.Concat(tokens) & suffix
@@ -188,7 +188,7 @@ Public Module SqlEngine
     ''' <summary>Drops what SQLite need not read: dbo., table hints, SET NOCOUNT; the server's fund list functions read the fund table; LIMIT as a name is bracketed.</summary>
     Private Sub Plain(ByVal tokens As List(Of String))
         For i As Integer = 0 To tokens.Count - 1
-            Dim name As String = NameOf_(tokens(i))
+            Dim name As String = TokenName(tokens(i))
             Dim [next] As Integer = NextCode(tokens, i)
             If String.Equals(name, "dbo", StringComparison.OrdinalIgnoreCase) AndAlso [next] >= 0 AndAlso tokens([next]) = "." Then
                 Blank(tokens, i, [next])
@@ -232,7 +232,7 @@ Public Module SqlEngine
                 If depth = 0 AndAlso tokens(j) = "," AndAlso NextCode(tokens, j) >= 0 Then starts.Add(NextCode(tokens, j))
             Next
             For k As Integer = starts.Count - 1 To 0 Step -1
-                Dim name As String = NameOf_(tokens(starts(k)))
+                Dim name As String = TokenName(tokens(starts(k)))
                 Dim equals As Integer = NextCode(tokens, starts(k))
                 If name Is Nothing OrElse (IsWord(tokens(starts(k))) AndAlso s_Keywords.Contains(name)) OrElse equals < 0 OrElse tokens(equals) <> "=" Then Continue For
                 Dim fieldEnd As Integer = If(k + 1 < starts.Count, PrevCode(tokens, starts(k + 1)), [end])
@@ -362,7 +362,7 @@ Public Module SqlEngine
         Do
             Dim dot As Integer = PrevCode(tokens, start)
             Dim owner As Integer = PrevCode(tokens, dot)
-            If dot < 0 OrElse owner < 0 OrElse tokens(dot) <> "." OrElse NameOf_(tokens(owner)) Is Nothing Then Return start
+            If dot < 0 OrElse owner < 0 OrElse tokens(dot) <> "." OrElse TokenName(tokens(owner)) Is Nothing Then Return start
             start = owner
         Loop
     End Function
@@ -385,7 +385,7 @@ Public Module SqlEngine
         Do
             Dim dot As Integer = NextCode(tokens, last)
             Dim member As Integer = NextCode(tokens, dot)
-            If dot < 0 OrElse member < 0 OrElse tokens(dot) <> "." OrElse NameOf_(tokens(member)) Is Nothing Then Return last
+            If dot < 0 OrElse member < 0 OrElse tokens(dot) <> "." OrElse TokenName(tokens(member)) Is Nothing Then Return last
             last = member
         Loop
     End Function
@@ -394,7 +394,7 @@ Public Module SqlEngine
     Private Function IsText(ByVal tokens As List(Of String), ByVal first As Integer, ByVal last As Integer, ByVal textColumns As HashSet(Of String)) As Boolean
         If first = last Then
             If tokens(first).StartsWith("'") Then Return True
-            Return NameOf_(tokens(first)) IsNot Nothing AndAlso textColumns.Contains(NameOf_(tokens(first)))
+            Return TokenName(tokens(first)) IsNot Nothing AndAlso textColumns.Contains(TokenName(tokens(first)))
         End If
         If tokens(last) <> ")" Then
             If tokens(first).Equals("CASE", StringComparison.OrdinalIgnoreCase) Then
@@ -419,9 +419,9 @@ Public Module SqlEngine
             If tokens(j) = ")" Then depth -= 1
             If tokens(j) = "||" AndAlso depth = 0 Then Return True
             If (tokens(j) = "," AndAlso depth = 0) OrElse j = last Then
-                Dim a As Integer = If(tokens(start).Trim() = "", NextCode(tokens, start), start)
-                Dim b As Integer = If(tokens(j - 1).Trim() = "", PrevCode(tokens, j - 1), j - 1)
-                If a >= 0 AndAlso b >= a AndAlso OperandEnd(tokens, a) = b AndAlso IsText(tokens, a, b, textColumns) Then Return True
+                Dim argFirst As Integer = If(tokens(start).Trim() = "", NextCode(tokens, start), start)
+                Dim argLast As Integer = If(tokens(j - 1).Trim() = "", PrevCode(tokens, j - 1), j - 1)
+                If argFirst >= 0 AndAlso argLast >= argFirst AndAlso OperandEnd(tokens, argFirst) = argLast AndAlso IsText(tokens, argFirst, argLast, textColumns) Then Return True
                 start = j + 1
             End If
         Next
@@ -435,11 +435,11 @@ Public Module SqlEngine
             aliases(table) = table
         Next
         For i As Integer = 0 To tokens.Count - 1
-            Dim name As String = NameOf_(tokens(i))
+            Dim name As String = TokenName(tokens(i))
             If name Is Nothing OrElse Not tables.Contains(name, StringComparer.OrdinalIgnoreCase) Then Continue For
             Dim j As Integer = NextCode(tokens, i)
             If j >= 0 AndAlso tokens(j).Equals("AS", StringComparison.OrdinalIgnoreCase) Then j = NextCode(tokens, j)
-            If j >= 0 AndAlso NameOf_(tokens(j)) IsNot Nothing AndAlso Not s_Keywords.Contains(tokens(j)) AndAlso Not aliases.ContainsKey(NameOf_(tokens(j))) Then aliases(NameOf_(tokens(j))) = tables.First(Function(t) t.Equals(name, StringComparison.OrdinalIgnoreCase))
+            If j >= 0 AndAlso TokenName(tokens(j)) IsNot Nothing AndAlso Not s_Keywords.Contains(tokens(j)) AndAlso Not aliases.ContainsKey(TokenName(tokens(j))) Then aliases(TokenName(tokens(j))) = tables.First(Function(t) t.Equals(name, StringComparison.OrdinalIgnoreCase))
         Next
         Return aliases
     End Function
@@ -449,7 +449,7 @@ Public Module SqlEngine
     End Function
 
     ''' <summary>The name a word or [bracketed name] gives; Nothing for any other token.</summary>
-    Private Function NameOf_(ByVal token As String) As String
+    Private Function TokenName(ByVal token As String) As String
         If IsWord(token) Then Return token
         If token.Length >= 2 AndAlso token(0) = "["c Then Return token.Substring(1, token.Length - 2)
         Return Nothing
@@ -933,12 +933,12 @@ Public Module SqlEngine
         connection.CreateFunction(Of Object, Object, Object, Object)("charindex", Function(find, s, start) CharIndex(find, s, start))
         connection.CreateFunction(Of Object, Object, Object)("tsql_left", Function(s, n) If(IsNull(s) OrElse IsNull(n), CObj(DBNull.Value), Left(Store.Text(s), Math.Max(0, CInt(Convert.ToDouble(n))))))
         connection.CreateFunction(Of Object, Object, Object)("tsql_right", Function(s, n) If(IsNull(s) OrElse IsNull(n), CObj(DBNull.Value), Right(Store.Text(s), Math.Max(0, CInt(Convert.ToDouble(n))))))
-        connection.CreateFunction(Of Object, Object, Object, Object)("datediff", Function(part, a, b) DateDiff_(part, a, b))
-        connection.CreateFunction(Of Object, Object, Object, Object)("dateadd", Function(part, n, d) DateAdd_(part, n, d))
-        connection.CreateFunction(Of Object, Object, Object)("datepart", Function(part, d) DatePart_(part, d))
-        connection.CreateFunction(Of Object, Object)("year", Function(d) DatePart_("year", d))
-        connection.CreateFunction(Of Object, Object)("month", Function(d) DatePart_("month", d))
-        connection.CreateFunction(Of Object, Object)("day", Function(d) DatePart_("day", d))
+        connection.CreateFunction(Of Object, Object, Object, Object)("datediff", Function(part, a, b) SqlDateDiff(part, a, b))
+        connection.CreateFunction(Of Object, Object, Object, Object)("dateadd", Function(part, n, d) SqlDateAdd(part, n, d))
+        connection.CreateFunction(Of Object, Object, Object)("datepart", Function(part, d) SqlDatePart(part, d))
+        connection.CreateFunction(Of Object, Object)("year", Function(d) SqlDatePart("year", d))
+        connection.CreateFunction(Of Object, Object)("month", Function(d) SqlDatePart("month", d))
+        connection.CreateFunction(Of Object, Object)("day", Function(d) SqlDatePart("day", d))
         connection.CreateFunction(Of Object, Object, Object)("tsql_convert", Function(type, v) ConvertTo(type, v, DBNull.Value))
         connection.CreateFunction(Of Object, Object, Object, Object)("tsql_convert", Function(type, v, style) ConvertTo(type, v, style))
         connection.CreateFunction(Of Object, Object)("isnumeric", Function(v) If(Not IsNull(v) AndAlso Decimal.TryParse(Store.Text(v), NumberStyles.Float, CultureInfo.InvariantCulture, New Decimal), 1L, 0L))
@@ -958,7 +958,7 @@ Public Module SqlEngine
         Return CLng(text.IndexOf(Store.Text(find), from - 1, StringComparison.OrdinalIgnoreCase) + 1)
     End Function
 
-    Private Function DateDiff_(ByVal part As Object, ByVal a As Object, ByVal b As Object) As Object
+    Private Function SqlDateDiff(ByVal part As Object, ByVal a As Object, ByVal b As Object) As Object
         Dim x As Date? = AsDate(a), y As Date? = AsDate(b)
         If Not x.HasValue OrElse Not y.HasValue Then Return DBNull.Value
         Dim p As Date = x.Value, q As Date = y.Value
@@ -974,7 +974,7 @@ Public Module SqlEngine
         Return CLng((q.Date - p.Date).TotalDays)
     End Function
 
-    Private Function DateAdd_(ByVal part As Object, ByVal n As Object, ByVal d As Object) As Object
+    Private Function SqlDateAdd(ByVal part As Object, ByVal n As Object, ByVal d As Object) As Object
         Dim x As Date? = AsDate(d)
         If Not x.HasValue OrElse IsNull(n) Then Return DBNull.Value
         Dim k As Integer = CInt(Math.Truncate(Convert.ToDouble(n, CultureInfo.InvariantCulture)))
@@ -990,7 +990,7 @@ Public Module SqlEngine
         Return DateText(x.Value.AddDays(k))
     End Function
 
-    Private Function DatePart_(ByVal part As Object, ByVal d As Object) As Object
+    Private Function SqlDatePart(ByVal part As Object, ByVal d As Object) As Object
         Dim x As Date? = AsDate(d)
         If Not x.HasValue Then Return DBNull.Value
         Select Case CStr(part).ToLowerInvariant()
