@@ -117,9 +117,9 @@ Namespace DevExpress.Spreadsheet
         End Function
 
         Public Function GetReferenceA1() As String
-            Dim a As String = ColumnCollection.ColumnName(LeftColumnIndex) & (TopRowIndex + 1).ToString()
-            If RowCount = 1 AndAlso ColumnCount = 1 Then Return a
-            Return a & ":" & ColumnCollection.ColumnName(RightColumnIndex) & (BottomRowIndex + 1).ToString()
+            Dim topLeft As String = ColumnCollection.ColumnName(LeftColumnIndex) & (TopRowIndex + 1).ToString()
+            If RowCount = 1 AndAlso ColumnCount = 1 Then Return topLeft
+            Return topLeft & ":" & ColumnCollection.ColumnName(RightColumnIndex) & (BottomRowIndex + 1).ToString()
         End Function
 
         Friend Function Contains(c As Cell) As Boolean

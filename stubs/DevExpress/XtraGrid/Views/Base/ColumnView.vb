@@ -872,34 +872,34 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub ApplySortAndFilter()
             Dim dv As DataView = DataView
             If dv Is Nothing Then Return
-            Dim parts As New List(Of String)
+            Dim sortParts As New List(Of String)
             Dim sorted = Columns.Where(Function(c) c.SortOrder <> DevExpress.Data.ColumnSortOrder.None OrElse c.GroupIndex >= 0) _
                 .OrderBy(Function(c) If(c.GroupIndex >= 0, c.GroupIndex - 1000, If(c.SortIndex >= 0, c.SortIndex, 500)))
             For Each c In sorted
                 If dv.Table.Columns.Contains(c.FieldName) Then
-                    parts.Add("[" & c.FieldName & "]" & If(c.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, " DESC", " ASC"))
+                    sortParts.Add("[" & c.FieldName & "]" & If(c.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, " DESC", " ASC"))
                 End If
             Next
             Try
-                If parts.Count = 0 AndAlso m_SourceView IsNot Nothing Then
+                If sortParts.Count = 0 AndAlso m_SourceView IsNot Nothing Then
                     dv.Sort = m_SourceView.Sort
                 Else
-                    dv.Sort = String.Join(", ", parts)
+                    dv.Sort = String.Join(", ", sortParts)
                 End If
             Catch ex As Exception
             End Try
-            Dim parts2 As New List(Of String)
+            Dim filterParts As New List(Of String)
             If m_SourceView IsNot Nothing Then
                 dv.RowStateFilter = m_SourceView.RowStateFilter
-                If m_SourceView.RowFilter <> "" Then parts2.Add("(" & m_SourceView.RowFilter & ")")
+                If m_SourceView.RowFilter <> "" Then filterParts.Add("(" & m_SourceView.RowFilter & ")")
             End If
-            If m_ActiveFilterString <> "" Then parts2.Add("(" & m_ActiveFilterString & ")")
+            If m_ActiveFilterString <> "" Then filterParts.Add("(" & m_ActiveFilterString & ")")
             For Each c In Columns
-                If Not String.IsNullOrEmpty(c.FilterInfo.FilterString) Then parts2.Add("(" & c.FilterInfo.FilterString & ")")
+                If Not String.IsNullOrEmpty(c.FilterInfo.FilterString) Then filterParts.Add("(" & c.FilterInfo.FilterString & ")")
             Next
-            Dim f As String = String.Join(" AND ", parts2)
+            Dim filter As String = String.Join(" AND ", filterParts)
             Try
-                dv.RowFilter = f.Replace("==", "=").Replace("!=", "<>")
+                dv.RowFilter = filter.Replace("==", "=").Replace("!=", "<>")
             Catch ex As Exception
             End Try
         End Sub
@@ -1403,10 +1403,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             If e.RowIndex < 0 Then Return
             ' the row clicked is the focused one, also where the grid did not hold the keyboard focus
             FocusedRowHandle = e.RowIndex
-            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            Dim mouseArgs As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
             Dim c As GridColumn = ColumnOf(e.ColumnIndex)
-            Dim a As New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(me2, e.RowIndex) With {.Column = c}
-            RaiseEvent RowClick(Me, a)
+            Dim rowClickArgs As New DevExpress.XtraGrid.Views.Grid.RowClickEventArgs(mouseArgs, e.RowIndex) With {.Column = c}
+            RaiseEvent RowClick(Me, rowClickArgs)
             Dim button As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit = If(c Is Nothing, Nothing, TryCast(GetCellEditor(e.RowIndex, c), DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit))
             If button IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not DevExpress.XtraGrid.GridCellPopupEditor.EditsItem(button) AndAlso button.Buttons.Count > 0 AndAlso TypeOf button IsNot DevExpress.XtraEditors.Repository.RepositoryItemDateEdit Then
                 ' the button under the mouse; a cell showing one button (or none drawn) runs it wherever it is clicked
