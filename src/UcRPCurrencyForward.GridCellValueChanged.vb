@@ -160,8 +160,8 @@ Partial Public Class UcRPCurrencyForward
                         Dim cCurrencyPair As String = UtilityService.GetDesc("qCurrencyPair", "aaAAACurrencyPairSdf", "qCurrencyPair", e.Value, "")
                         Dim cHedge As String = GetParam(cCurrencyPair, "/", 1).ToString
                         Dim cSettle As String = GetParam(cCurrencyPair, "/", 2).ToString
-                        Dim xXX() As String = {cHedge, cSettle}
-                        riCurrencyPair.Items.AddRange(xXX)
+                        Dim cPairCurrencies() As String = {cHedge, cSettle}
+                        riCurrencyPair.Items.AddRange(cPairCurrencies)
                         GridControl1.RepositoryItems.Add(riCurrencyPair)
                         GvHedgeCurr.ColumnEdit = riCurrencyPair
                         GvSettledCurr.ColumnEdit = riCurrencyPair

@@ -17,7 +17,7 @@ Partial Public Class UcRPCurrencyForward
     Private Sub ImportProcess(ByVal v_sProdType As String, ByVal v_ObjSheet As Microsoft.Office.Interop.Excel.Worksheet, Optional ByVal ov_iMaxRec As Integer = 0)
         Try
             Dim i As Integer
-            Dim JJ As Excel.Range = Nothing
+            Dim oSheetRow As Excel.Range = Nothing
             Dim sColName As String = ""
             Dim dtaTemp As New DataTable
             Dim iMaxRec As Integer
@@ -28,7 +28,7 @@ Partial Public Class UcRPCurrencyForward
             ' This value is not used by the loop below, which runs to ov_iMaxRec instead.
             iMaxRec = v_ObjSheet.UsedRange.Rows.Count  'untuk nampilin semua baris di excel kadang ada data sampah dari bawah
 
-            JJ = v_ObjSheet.Range("2:2")
+            oSheetRow = v_ObjSheet.Range("2:2")
 
             ' Row 2 holds the headers and data starts at row 3. With the default ov_iMaxRec of 0,
             ' or any value below 3, no rows are read.
@@ -44,11 +44,11 @@ Partial Public Class UcRPCurrencyForward
             For i = iStartRec To ov_iMaxRec
                 Dim iCol As Integer = 0
                 drc = dtaTemp.NewRow
-                JJ = v_ObjSheet.Range(i & ":" & i) 'Baris ke i
+                oSheetRow = v_ObjSheet.Range(i & ":" & i) 'Baris ke i
 
-                For Each oRow In JJ
+                For Each oRow In oSheetRow
                     iCol = iCol + 1
-                    ' JJ is a whole worksheet row, so this exit stops the cell loop after the last
+                    ' oSheetRow is a whole worksheet row, so this exit stops the cell loop after the last
                     ' table column. Extra sheet columns are dropped.
                     If iCol > dtaTemp.Columns.Count Then Exit For 'merubah kurangnya kolom di database
                     drc(iCol - 1) = oRow.value
@@ -69,39 +69,39 @@ Partial Public Class UcRPCurrencyForward
             End If
 
             GridControl1.DataSource = dtaTemp
-            ' Sorting is cleared so that grid row handle JJJ points to the same record as
-            ' dtaTemp.Rows(JJJ).
+            ' Sorting is cleared so that grid row handle iRowHandle points to the same record as
+            ' dtaTemp.Rows(iRowHandle).
             GridView1.ClearSorting()
             With GridView1
-                Dim JJJ As Integer
-                For JJJ = 0 To .RowCount - 1
-                    GridView1.SetRowCellValue(JJJ, "qRepresentativeID", "")
-                    GridView1.SetRowCellValue(JJJ, "WSProfit", "")
-                    GridView1.SetRowCellValue(JJJ, "qInstructionID", "")
-                    GridView1.SetRowCellValue(JJJ, "qGroupID", "")
-                    GridView1.SetRowCellValue(JJJ, "qCurTrnID", "")
+                Dim iRowHandle As Integer
+                For iRowHandle = 0 To .RowCount - 1
+                    GridView1.SetRowCellValue(iRowHandle, "qRepresentativeID", "")
+                    GridView1.SetRowCellValue(iRowHandle, "WSProfit", "")
+                    GridView1.SetRowCellValue(iRowHandle, "qInstructionID", "")
+                    GridView1.SetRowCellValue(iRowHandle, "qGroupID", "")
+                    GridView1.SetRowCellValue(iRowHandle, "qCurTrnID", "")
 
-                    GridView1.SetRowCellValue(JJJ, "CurrencyPair", UCase(Trim(dtaTemp.Rows(JJJ).Item("CurrencyPair"))))
-                    GridView1.SetRowCellValue(JJJ, "HedgeCurrency", UCase(Trim(dtaTemp.Rows(JJJ).Item("HedgeCurrency"))))
-                    GridView1.SetRowCellValue(JJJ, "SettledCurrency", UCase(Trim(dtaTemp.Rows(JJJ).Item("SettledCurrency"))))
-                    bVeto = VetoChecking(.GetRowCellValue(JJJ, "qFundCode"), .GetRowCellValue(JJJ, "qStockCode"), sVetoErr, .GetRowCellValue(JJJ, "qTrnCode"))  'maintain master bisa warning disini
-                    GridView1.SetRowCellValue(JJJ, "Veto", bVeto)
-                    GridView1.SetRowCellValue(JJJ, "VetoErr", sVetoErr)
+                    GridView1.SetRowCellValue(iRowHandle, "CurrencyPair", UCase(Trim(dtaTemp.Rows(iRowHandle).Item("CurrencyPair"))))
+                    GridView1.SetRowCellValue(iRowHandle, "HedgeCurrency", UCase(Trim(dtaTemp.Rows(iRowHandle).Item("HedgeCurrency"))))
+                    GridView1.SetRowCellValue(iRowHandle, "SettledCurrency", UCase(Trim(dtaTemp.Rows(iRowHandle).Item("SettledCurrency"))))
+                    bVeto = VetoChecking(.GetRowCellValue(iRowHandle, "qFundCode"), .GetRowCellValue(iRowHandle, "qStockCode"), sVetoErr, .GetRowCellValue(iRowHandle, "qTrnCode"))  'maintain master bisa warning disini
+                    GridView1.SetRowCellValue(iRowHandle, "Veto", bVeto)
+                    GridView1.SetRowCellValue(iRowHandle, "VetoErr", sVetoErr)
 
                     ' Only WC rows keep the master ID from the sheet. All other transaction codes
                     ' get a blank one.
-                    If .GetRowCellValue(JJJ, "qTrnCode") = "WC" Then
-                        GridView1.SetRowCellValue(JJJ, "qMasterID", dtaTemp.Rows(JJJ).Item("qMasterID"))
+                    If .GetRowCellValue(iRowHandle, "qTrnCode") = "WC" Then
+                        GridView1.SetRowCellValue(iRowHandle, "qMasterID", dtaTemp.Rows(iRowHandle).Item("qMasterID"))
 
                     Else
-                        GridView1.SetRowCellValue(JJJ, "qMasterID", "")
+                        GridView1.SetRowCellValue(iRowHandle, "qMasterID", "")
 
                     End If
-                    If .GetRowCellValue(JJJ, "fRefPrice") = 0 Or .GetRowCellValue(JJJ, "qTrnCode") = "WO" Then
-                        GridView1.SetRowCellValue(JJJ, "fRefPrice", .GetRowCellValue(JJJ, "CloseRefPrice"))
+                    If .GetRowCellValue(iRowHandle, "fRefPrice") = 0 Or .GetRowCellValue(iRowHandle, "qTrnCode") = "WO" Then
+                        GridView1.SetRowCellValue(iRowHandle, "fRefPrice", .GetRowCellValue(iRowHandle, "CloseRefPrice"))
                     End If
 
-                    If .GetRowCellValue(JJJ, "qTrnCode") = "WO" Then GridView1.SetRowCellValue(JJJ, "CloseRefPrice", 0)
+                    If .GetRowCellValue(iRowHandle, "qTrnCode") = "WO" Then GridView1.SetRowCellValue(iRowHandle, "CloseRefPrice", 0)
 
                 Next
             End With
