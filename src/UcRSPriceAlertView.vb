@@ -576,17 +576,17 @@ Public Class UcRSPriceAlertView
                         ' A new mapping is saved only when the service returned a numeric price
                         ' for the guessed code. Codes that were not quoted are not persisted.
                         If Double.TryParse(stockTable(i)("LivePrice").ToString(), number) Then
-                            Dim fooMapStockByLocalCode As New RS_MatchingEngine.DsProGenFo.FoCTMMapStockPdfDataTable
-                            fooMapStockByLocalCode = FendarenServices.MatchingEngineService.GetFoCTMMapStockByLocalCode(stockTable(i)("qStockCode"))
+                            Dim tblMapStockByLocalCode As New RS_MatchingEngine.DsProGenFo.FoCTMMapStockPdfDataTable
+                            tblMapStockByLocalCode = FendarenServices.MatchingEngineService.GetFoCTMMapStockByLocalCode(stockTable(i)("qStockCode"))
                             'Check if got inside
                             If Not stockTable(i)("ChangeStockCode") = "" Then
-                                If fooMapStockByLocalCode.Rows.Count > 0 Then
+                                If tblMapStockByLocalCode.Rows.Count > 0 Then
                                     ' The mapping is replaced by deleting the old external code
                                     ' and then inserting the new one. Nothing is written when the
                                     ' stored code already matches.
-                                    If Not fooMapStockByLocalCode(0).qExtCode = stockTable(i)("ChangeStockCode") Then
+                                    If Not tblMapStockByLocalCode(0).qExtCode = stockTable(i)("ChangeStockCode") Then
 
-                                        FendarenServices.MatchingEngineService.DeleteFoCTMMapStockByExtCode(fooMapStockByLocalCode(0).qExtCode)
+                                        FendarenServices.MatchingEngineService.DeleteFoCTMMapStockByExtCode(tblMapStockByLocalCode(0).qExtCode)
                                         FendarenServices.MatchingEngineService.InsertFoCTMMapStock(CStr(stockTable(i)("ChangeStockCode")), CStr(stockTable(i)("qStockCode")), "YAHOO", FendarenServices.UtilityService.GetBoBizDate(0, 0), SecurityManager.CurrentUser.U_ID)
                                     End If
                                 Else
@@ -678,14 +678,14 @@ Public Class UcRSPriceAlertView
         ' An empty symbol saves nothing, so clearing the cell leaves the stored mapping unchanged.
         If Not yahooStockCode = "" Then
 
-            Dim fooMapStockByLocalCode As New RS_MatchingEngine.DsProGenFo.FoCTMMapStockPdfDataTable
-            fooMapStockByLocalCode = FendarenServices.MatchingEngineService.GetFoCTMMapStockByLocalCode(stockCode)
+            Dim tblMapStockByLocalCode As New RS_MatchingEngine.DsProGenFo.FoCTMMapStockPdfDataTable
+            tblMapStockByLocalCode = FendarenServices.MatchingEngineService.GetFoCTMMapStockByLocalCode(stockCode)
 
             'Check if got inside
-            If fooMapStockByLocalCode.Rows.Count > 0 Then
-                If Not fooMapStockByLocalCode(0).qExtCode = yahooStockCode Then
+            If tblMapStockByLocalCode.Rows.Count > 0 Then
+                If Not tblMapStockByLocalCode(0).qExtCode = yahooStockCode Then
 
-                    FendarenServices.MatchingEngineService.DeleteFoCTMMapStockByExtCode(fooMapStockByLocalCode(0).qExtCode)
+                    FendarenServices.MatchingEngineService.DeleteFoCTMMapStockByExtCode(tblMapStockByLocalCode(0).qExtCode)
 
                     FendarenServices.MatchingEngineService.InsertFoCTMMapStock(yahooStockCode, stockCode, "YAHOO", FendarenServices.UtilityService.GetBoBizDate(0, 0), SecurityManager.CurrentUser.U_ID)
                 End If
@@ -755,12 +755,12 @@ Public Class UcRSPriceAlertView
 
                     Dim ParamSymbolString As String = ""
                     For i As Integer = 0 To tblPriceAlert.Rows.Count - 1
-                        Dim fooMapStockByLocalCode As New RS_MatchingEngine.DsProGenFo.FoCTMMapStockPdfDataTable
-                        fooMapStockByLocalCode = FendarenServices.MatchingEngineService.GetFoCTMMapStockByLocalCode(tblPriceAlert(i)("qStockCode"))
+                        Dim tblMapStockByLocalCode As New RS_MatchingEngine.DsProGenFo.FoCTMMapStockPdfDataTable
+                        tblMapStockByLocalCode = FendarenServices.MatchingEngineService.GetFoCTMMapStockByLocalCode(tblPriceAlert(i)("qStockCode"))
 
                         Dim SymbolString As String
-                        If fooMapStockByLocalCode.Rows.Count > 0 Then
-                            SymbolString = fooMapStockByLocalCode(0).qExtCode
+                        If tblMapStockByLocalCode.Rows.Count > 0 Then
+                            SymbolString = tblMapStockByLocalCode(0).qExtCode
                         Else
                             SymbolString = ""
                         End If
