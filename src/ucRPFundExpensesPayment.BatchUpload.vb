@@ -162,55 +162,55 @@ Partial Public Class UcRPFundExpensesPayment
                 ' currency, pay currency, then payment mode. Each check lists every failing row of
                 ' its kind but stops at the first kind that has failures. Matching is on the exact
                 ' code text.
-                Dim InvalidTable1 = newTable.AsEnumerable().Where(Function(table1)
+                Dim InvalidFundCodeRows = newTable.AsEnumerable().Where(Function(table1)
                                                                       Return Not vs_FundTagList.AsEnumerable().Any(Function(f) f.Item("qFundCode").ToString() = table1.Item("qFundCode").ToString())
                                                                   End Function).Select(Function(table1)
                                                                                            Return table1
                                                                                        End Function)
 
-                Dim InvalidTable11 As DataTable = New DataTable()
+                Dim InvalidFundCodeTable As DataTable = New DataTable()
 
-                If InvalidTable1.Count > 0 Then
+                If InvalidFundCodeRows.Count > 0 Then
                     ' ToTable with distinct = False keeps one line per failing row. The message
                     ' then reads, for example, "5 - Fund Code:  X1, 9 - Fund Code:  X2".
-                    InvalidTable11 = InvalidTable1.CopyToDataTable().DefaultView.ToTable(False, "qFundCode", "RowNum")
+                    InvalidFundCodeTable = InvalidFundCodeRows.CopyToDataTable().DefaultView.ToTable(False, "qFundCode", "RowNum")
 
                     Dim ErrorMsg As String = ""
 
-                    If InvalidTable11.Rows.Count > 0 Then
+                    If InvalidFundCodeTable.Rows.Count > 0 Then
 
-                        For i As Integer = 0 To InvalidTable11.Rows.Count - 1
-                            ErrorMsg = ErrorMsg & InvalidTable11(i).Item("RowNum") & " - Fund Code:  " & InvalidTable11(i).Item("qFundCode") & IIf(i = InvalidTable11.Rows.Count - 1, "", ", ")
+                        For i As Integer = 0 To InvalidFundCodeTable.Rows.Count - 1
+                            ErrorMsg = ErrorMsg & InvalidFundCodeTable(i).Item("RowNum") & " - Fund Code:  " & InvalidFundCodeTable(i).Item("qFundCode") & IIf(i = InvalidFundCodeTable.Rows.Count - 1, "", ", ")
                         Next
                         XtraMessageBox.Show(MYLanguage.Str_InvalidFundCode & ErrorMsg)
                         Exit Sub
                     End If
                 End If
 
-                Dim InvalidTable2 = newTable.AsEnumerable().Where(Function(table1)
+                Dim InvalidExpTypeRows = newTable.AsEnumerable().Where(Function(table1)
                                                                       Return Not vs_ExpensesTypeList.AsEnumerable().Any(Function(f) f.Item("qExpType").ToString() = table1.Item("qExpType").ToString())
                                                                   End Function).Select(Function(table1)
                                                                                            Return table1
                                                                                        End Function)
 
-                Dim InvalidTable22 As DataTable = New DataTable()
+                Dim InvalidExpTypeTable As DataTable = New DataTable()
 
-                If InvalidTable2.Count > 0 Then
-                    InvalidTable22 = InvalidTable2.CopyToDataTable().DefaultView.ToTable(False, "qExpType", "RowNum")
+                If InvalidExpTypeRows.Count > 0 Then
+                    InvalidExpTypeTable = InvalidExpTypeRows.CopyToDataTable().DefaultView.ToTable(False, "qExpType", "RowNum")
 
                     Dim ErrorMsg As String = ""
 
-                    If InvalidTable22.Rows.Count > 0 Then
+                    If InvalidExpTypeTable.Rows.Count > 0 Then
 
-                        For i As Integer = 0 To InvalidTable22.Rows.Count - 1
-                            ErrorMsg = ErrorMsg & InvalidTable22(i).Item("RowNum") & " - Expenses Type: " & InvalidTable22(i).Item("qExpType") & IIf(i = InvalidTable22.Rows.Count - 1, "", ", ")
+                        For i As Integer = 0 To InvalidExpTypeTable.Rows.Count - 1
+                            ErrorMsg = ErrorMsg & InvalidExpTypeTable(i).Item("RowNum") & " - Expenses Type: " & InvalidExpTypeTable(i).Item("qExpType") & IIf(i = InvalidExpTypeTable.Rows.Count - 1, "", ", ")
                         Next
                         XtraMessageBox.Show("Invalid Expenses Type found at row " & ErrorMsg)
                         Exit Sub
                     End If
                 End If
 
-                Dim InvalidTable3 = newTable.AsEnumerable().Where(Function(table1)
+                Dim InvalidPayeeCodeRows = newTable.AsEnumerable().Where(Function(table1)
                                                                       ' This only confirms the payee code exists. Whether
                                                                       ' it is tagged to the row's fund and expense type is
                                                                       ' checked in the loop further down.
@@ -219,24 +219,24 @@ Partial Public Class UcRPFundExpensesPayment
                                                                                            Return table1
                                                                                        End Function)
 
-                Dim InvalidTable33 As DataTable = New DataTable()
+                Dim InvalidPayeeCodeTable As DataTable = New DataTable()
 
-                If InvalidTable3.Count > 0 Then
-                    InvalidTable33 = InvalidTable3.CopyToDataTable().DefaultView.ToTable(False, "qPayeeCode", "RowNum")
+                If InvalidPayeeCodeRows.Count > 0 Then
+                    InvalidPayeeCodeTable = InvalidPayeeCodeRows.CopyToDataTable().DefaultView.ToTable(False, "qPayeeCode", "RowNum")
 
                     Dim ErrorMsg As String = ""
 
-                    If InvalidTable33.Rows.Count > 0 Then
+                    If InvalidPayeeCodeTable.Rows.Count > 0 Then
 
-                        For i As Integer = 0 To InvalidTable33.Rows.Count - 1
-                            ErrorMsg = ErrorMsg & InvalidTable33(i).Item("RowNum") & " - Payee Code: " & InvalidTable33(i).Item("qPayeeCode") & IIf(i = InvalidTable33.Rows.Count - 1, "", ", ")
+                        For i As Integer = 0 To InvalidPayeeCodeTable.Rows.Count - 1
+                            ErrorMsg = ErrorMsg & InvalidPayeeCodeTable(i).Item("RowNum") & " - Payee Code: " & InvalidPayeeCodeTable(i).Item("qPayeeCode") & IIf(i = InvalidPayeeCodeTable.Rows.Count - 1, "", ", ")
                         Next
                         XtraMessageBox.Show("Invalid Payee Code found at Row : " & ErrorMsg)
                         Exit Sub
                     End If
                 End If
 
-                Dim InvalidTable4 = newTable.AsEnumerable().Where(Function(table1)
+                Dim InvalidAccrualCurrencyRows = newTable.AsEnumerable().Where(Function(table1)
                                                                       ' Accrual and pay currencies are both checked
                                                                       ' against the same currency list.
                                                                       Return Not vs_CurrencyCodeList.AsEnumerable().Any(Function(f) f.Item("qCurrencyCode").ToString() = table1.Item("AccrualCurrency").ToString())
@@ -244,47 +244,47 @@ Partial Public Class UcRPFundExpensesPayment
                                                                                            Return table1
                                                                                        End Function)
 
-                Dim InvalidTable44 As DataTable = New DataTable()
+                Dim InvalidAccrualCurrencyTable As DataTable = New DataTable()
 
-                If InvalidTable4.Count > 0 Then
-                    InvalidTable44 = InvalidTable4.CopyToDataTable().DefaultView.ToTable(False, "AccrualCurrency", "RowNum")
+                If InvalidAccrualCurrencyRows.Count > 0 Then
+                    InvalidAccrualCurrencyTable = InvalidAccrualCurrencyRows.CopyToDataTable().DefaultView.ToTable(False, "AccrualCurrency", "RowNum")
 
                     Dim ErrorMsg As String = ""
 
-                    If InvalidTable44.Rows.Count > 0 Then
+                    If InvalidAccrualCurrencyTable.Rows.Count > 0 Then
 
-                        For i As Integer = 0 To InvalidTable44.Rows.Count - 1
-                            ErrorMsg = ErrorMsg & InvalidTable44(i).Item("RowNum") & " - Accrual Currency: " & InvalidTable44(i).Item("AccrualCurrency") & IIf(i = InvalidTable44.Rows.Count - 1, "", ", ")
+                        For i As Integer = 0 To InvalidAccrualCurrencyTable.Rows.Count - 1
+                            ErrorMsg = ErrorMsg & InvalidAccrualCurrencyTable(i).Item("RowNum") & " - Accrual Currency: " & InvalidAccrualCurrencyTable(i).Item("AccrualCurrency") & IIf(i = InvalidAccrualCurrencyTable.Rows.Count - 1, "", ", ")
                         Next
                         XtraMessageBox.Show("Invalid Accrual Currency found at Row : " & ErrorMsg)
                         Exit Sub
                     End If
                 End If
 
-                Dim InvalidTable5 = newTable.AsEnumerable().Where(Function(table1)
+                Dim InvalidPayCurrencyRows = newTable.AsEnumerable().Where(Function(table1)
                                                                       Return Not vs_CurrencyCodeList.AsEnumerable().Any(Function(f) f.Item("qCurrencyCode").ToString() = table1.Item("PayCurrency").ToString())
                                                                   End Function).Select(Function(table1)
                                                                                            Return table1
                                                                                        End Function)
 
-                Dim InvalidTable55 As DataTable = New DataTable()
+                Dim InvalidPayCurrencyTable As DataTable = New DataTable()
 
-                If InvalidTable5.Count > 0 Then
-                    InvalidTable55 = InvalidTable5.CopyToDataTable().DefaultView.ToTable(False, "PayCurrency", "RowNum")
+                If InvalidPayCurrencyRows.Count > 0 Then
+                    InvalidPayCurrencyTable = InvalidPayCurrencyRows.CopyToDataTable().DefaultView.ToTable(False, "PayCurrency", "RowNum")
 
                     Dim ErrorMsg As String = ""
 
-                    If InvalidTable55.Rows.Count > 0 Then
+                    If InvalidPayCurrencyTable.Rows.Count > 0 Then
 
-                        For i As Integer = 0 To InvalidTable55.Rows.Count - 1
-                            ErrorMsg = ErrorMsg & InvalidTable55(i).Item("RowNum") & " - Pay Currency: " & InvalidTable55(i).Item("PayCurrency") & IIf(i = InvalidTable55.Rows.Count - 1, "", ", ")
+                        For i As Integer = 0 To InvalidPayCurrencyTable.Rows.Count - 1
+                            ErrorMsg = ErrorMsg & InvalidPayCurrencyTable(i).Item("RowNum") & " - Pay Currency: " & InvalidPayCurrencyTable(i).Item("PayCurrency") & IIf(i = InvalidPayCurrencyTable.Rows.Count - 1, "", ", ")
                         Next
                         XtraMessageBox.Show("Invalid Pay Currency found at Row : " & ErrorMsg)
                         Exit Sub
                     End If
                 End If
 
-                Dim InvalidTable6 = newTable.AsEnumerable().Where(Function(table1)
+                Dim InvalidPaymentModeRows = newTable.AsEnumerable().Where(Function(table1)
                                                                       ' PaymentMode holds column K converted through CDec,
                                                                       ' so it matches only when that text equals a
                                                                       ' qPaymentModeID exactly.
@@ -293,17 +293,17 @@ Partial Public Class UcRPFundExpensesPayment
                                                                                            Return table1
                                                                                        End Function)
 
-                Dim InvalidTable66 As DataTable = New DataTable()
+                Dim InvalidPaymentModeTable As DataTable = New DataTable()
 
-                If InvalidTable6.Count > 0 Then
-                    InvalidTable66 = InvalidTable6.CopyToDataTable().DefaultView.ToTable(False, "PaymentMode", "RowNum")
+                If InvalidPaymentModeRows.Count > 0 Then
+                    InvalidPaymentModeTable = InvalidPaymentModeRows.CopyToDataTable().DefaultView.ToTable(False, "PaymentMode", "RowNum")
 
                     Dim ErrorMsg As String = ""
 
-                    If InvalidTable66.Rows.Count > 0 Then
+                    If InvalidPaymentModeTable.Rows.Count > 0 Then
 
-                        For i As Integer = 0 To InvalidTable66.Rows.Count - 1
-                            ErrorMsg = ErrorMsg & InvalidTable66(i).Item("RowNum") & " - Payment Mode ID: " & InvalidTable66(i).Item("PaymentMode") & IIf(i = InvalidTable66.Rows.Count - 1, "", ", ")
+                        For i As Integer = 0 To InvalidPaymentModeTable.Rows.Count - 1
+                            ErrorMsg = ErrorMsg & InvalidPaymentModeTable(i).Item("RowNum") & " - Payment Mode ID: " & InvalidPaymentModeTable(i).Item("PaymentMode") & IIf(i = InvalidPaymentModeTable.Rows.Count - 1, "", ", ")
                         Next
                         XtraMessageBox.Show("Invalid Payment Mode ID found at Row : " & ErrorMsg)
                         Exit Sub
