@@ -124,18 +124,18 @@ Public Class UcRAAMLTransactionMonitoring
                 Dim fCounter As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
 
                 For Each rowX As System.Data.DataRow In dtSort.Rows
-                    Dim QQ1 = rowX("qFundCode").ToString().Trim()
+                    Dim sFundCode = rowX("qFundCode").ToString().Trim()
 
-                    If fCounter.ContainsKey(QQ1) Then
-                        fCounter(QQ1) += 1
+                    If fCounter.ContainsKey(sFundCode) Then
+                        fCounter(sFundCode) += 1
                     Else
 
-                        fCounter.Add(QQ1, 1)
+                        fCounter.Add(sFundCode, 1)
                     End If
 
                     ' FundSeq is the 1-based position of the row within its fund. For example,
                     ' rows for funds A, A, B get 1, 2, 1.
-                    rowX("FundSeq") = fCounter(QQ1)
+                    rowX("FundSeq") = fCounter(sFundCode)
                 Next
 
                 gcAMLTrnMonitoring.DataSource = dtSort
