@@ -467,11 +467,11 @@ Partial Public Class UcRPFXSwap
 	Private Function CheckStockApprovalStatus() As Boolean
 		Dim rtnValue As Boolean = False
 
-		Dim AA As RS_SDFTran.dsSDFTran.aaAAASecuritySdfDataTable
-		AA = FendarenServices.SDFTranService.GetSecurityByStockCode(txtStockCode.Text)
+		Dim DTSecurity As RS_SDFTran.dsSDFTran.aaAAASecuritySdfDataTable
+		DTSecurity = FendarenServices.SDFTranService.GetSecurityByStockCode(txtStockCode.Text)
 
-		If AA.Rows.Count > 0 Then
-			If AA(0).Inactive = 99 Then
+		If DTSecurity.Rows.Count > 0 Then
+			If DTSecurity(0).Inactive = 99 Then
 				rtnValue = False
 			Else
 				rtnValue = True
