@@ -38,22 +38,22 @@ Partial Public Class UcRPUTFTransferInOut
             Dim blsPurchasePrice As Boolean
             Dim dAmount As Double
 
-            Dim testcolumnValueDate As DevExpress.XtraGrid.Columns.GridColumn
-            testcolumnValueDate = GridView2.Columns("ValueDate")
+            Dim colValueDate As DevExpress.XtraGrid.Columns.GridColumn
+            colValueDate = GridView2.Columns("ValueDate")
 
-            Dim testcolumnTradeDate As DevExpress.XtraGrid.Columns.GridColumn
-            testcolumnTradeDate = GridView2.Columns("TradeDate")
+            Dim colTradeDate As DevExpress.XtraGrid.Columns.GridColumn
+            colTradeDate = GridView2.Columns("TradeDate")
 
-            Dim testcolumnPurchasePrice As DevExpress.XtraGrid.Columns.GridColumn
-            testcolumnPurchasePrice = GridView2.Columns("PurchasePrice")
+            Dim colPurchasePrice As DevExpress.XtraGrid.Columns.GridColumn
+            colPurchasePrice = GridView2.Columns("PurchasePrice")
 
-            Dim testcolumnUnitFaceValue As DevExpress.XtraGrid.Columns.GridColumn
-            testcolumnUnitFaceValue = GridView2.Columns("UnitFaceValue")
-            Dim testcolumnamount As DevExpress.XtraGrid.Columns.GridColumn
-            testcolumnamount = GridView2.Columns("Amount")
+            Dim colUnitFaceValue As DevExpress.XtraGrid.Columns.GridColumn
+            colUnitFaceValue = GridView2.Columns("UnitFaceValue")
+            Dim colAmount As DevExpress.XtraGrid.Columns.GridColumn
+            colAmount = GridView2.Columns("Amount")
 
-            Dim testcolumnprceed As DevExpress.XtraGrid.Columns.GridColumn
-            testcolumnprceed = GridView2.Columns("Proceed")
+            Dim colProceed As DevExpress.XtraGrid.Columns.GridColumn
+            colProceed = GridView2.Columns("Proceed")
 
             blsDateTrade = IsDate(GridView2.GetRowCellValue(e.RowHandle, gcTradeDate))
 
@@ -67,33 +67,33 @@ Partial Public Class UcRPUTFTransferInOut
             blsPurchasePrice = IsNumeric(GridView2.GetRowCellValue(e.RowHandle, gcPurchasePrice))
 
             If blsDateTrade = False Then
-                GridView2.SetColumnError(testcolumnTradeDate, MYLanguage.Str_InvalidDate)
+                GridView2.SetColumnError(colTradeDate, MYLanguage.Str_InvalidDate)
             Else
-                GridView2.SetColumnError(testcolumnTradeDate, "")
+                GridView2.SetColumnError(colTradeDate, "")
             End If
 
             If blsDate = False Then
-                GridView2.SetColumnError(testcolumnValueDate, MYLanguage.Str_InvalidDate)
+                GridView2.SetColumnError(colValueDate, MYLanguage.Str_InvalidDate)
             Else
-                GridView2.SetColumnError(testcolumnValueDate, "")
+                GridView2.SetColumnError(colValueDate, "")
             End If
 
             If blsPurchasePrice = False Then
-                GridView2.SetColumnError(testcolumnPurchasePrice, MYLanguage.Str_Invalidvalue)
+                GridView2.SetColumnError(colPurchasePrice, MYLanguage.Str_Invalidvalue)
             Else
-                GridView2.SetColumnError(testcolumnPurchasePrice, "")
+                GridView2.SetColumnError(colPurchasePrice, "")
             End If
 
             If blsUnitFaceValue = False Then
-                GridView2.SetColumnError(testcolumnUnitFaceValue, MYLanguage.Str_Invalidvalue)
+                GridView2.SetColumnError(colUnitFaceValue, MYLanguage.Str_Invalidvalue)
             Else
-                GridView2.SetColumnError(testcolumnUnitFaceValue, "")
+                GridView2.SetColumnError(colUnitFaceValue, "")
             End If
 
             If blsQty = False Then
-                GridView2.SetColumnError(testcolumnamount, MYLanguage.Str_Invalidvalue)
+                GridView2.SetColumnError(colAmount, MYLanguage.Str_Invalidvalue)
             Else
-                GridView2.SetColumnError(testcolumnamount, "")
+                GridView2.SetColumnError(colAmount, "")
             End If
 
             Dim dPurchasePrice As Double

@@ -362,15 +362,15 @@ Partial Public Class UcRPUTFTransferInOut
             ' A transfer-out is mirrored as a transfer-in only when the tick is on, the type
             ' is UK and a target fund is chosen. Otherwise only the single row above is added.
             If ChkTransferTo.Checked = True And transferType Like "UK" And cmbFundTran.Text <> "" Then
-                Dim trfcd
+                Dim transferInType
 
                 If transferType Like "UK" Then
-                    trfcd = "UJ"
+                    transferInType = "UJ"
                 End If
 
                 row = dtTransferData.NewRow()
                 row(dtTransferData.Columns("qProductType")) = productType
-                row(dtTransferData.Columns("qTrnCode")) = trfcd
+                row(dtTransferData.Columns("qTrnCode")) = transferInType
                 ' The mirrored row goes into the target fund from cmbFundTran. Stock, amounts,
                 ' dates and remarks are copied from the source entry.
                 row(dtTransferData.Columns("qFundCode")) = cmbFundTran.Text
