@@ -266,21 +266,21 @@ Partial Public Class UcRPFXDealEntry
     End Sub
 
     ''' <summary>
-    ''' Returns the opposite of bb.
+    ''' Returns the opposite of bValue.
     ''' </summary>
-    Private Function ReBoo(ByVal bb As Boolean) As Boolean
-        If bb = True Then
-            ReBoo = False
+    Private Function Negate(ByVal bValue As Boolean) As Boolean
+        If bValue = True Then
+            Negate = False
         Else
-            ReBoo = True
+            Negate = True
         End If
     End Function
     ''' <summary>
     ''' In import mode the order group and the list button are disabled; otherwise they are enabled.
     ''' </summary>
     Private Sub ImportMode(ByVal bImportMode As Boolean)
-        gcOrderInfo.Enabled = ReBoo(bImportMode)
-        btnList.Enabled = ReBoo(bImportMode)
+        gcOrderInfo.Enabled = Negate(bImportMode)
+        btnList.Enabled = Negate(bImportMode)
 
         HandleAppearance()
     End Sub
