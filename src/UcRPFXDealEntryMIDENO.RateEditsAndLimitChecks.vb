@@ -134,13 +134,13 @@ Partial Public Class UcRPFXDealEntryMIDENO
     End Sub
 
     ''' <summary>
-    ''' Returns the opposite of bb.
+    ''' Returns the opposite of bValue.
     ''' </summary>
-    Private Function ReBoo(ByVal bb As Boolean) As Boolean
-        If bb Then
-            ReBoo = False
+    Private Function Negate(ByVal bValue As Boolean) As Boolean
+        If bValue Then
+            Negate = False
         Else
-            ReBoo = True
+            Negate = True
         End If
     End Function
 
