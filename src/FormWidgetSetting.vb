@@ -13,7 +13,7 @@ Public Class FormWidgetSetting
         Try
             'attach data
             Dim i As Integer = 0
-            Dim tmpT As String
+            Dim widgetType As String
             Dim dt As New DataTable With {.TableName = "DT"}
             ' Starts with one empty slot so ar is never Nothing, even when no widget types are
             ' returned.
@@ -28,9 +28,9 @@ Public Class FormWidgetSetting
             '*** Load widget type for user
             dt = FendarenServiceRef.FendarenServices.RadarReportService.GetDynamicReportData(1, "_RptWidgetUser", "qWidgetType", "U_ID", FendarenServiceRef.SecurityManager.CurrentUser.U_ID, "=", Nothing, Nothing)
             For i = 0 To ChkWidget.Items.Count - 1
-                tmpT = ar(i)
+                widgetType = ar(i)
                 For Each rw In dt.Rows
-                    If rw.Item("qWidgetType") = tmpT Then
+                    If rw.Item("qWidgetType") = widgetType Then
                         ChkWidget.SetItemChecked(i, True)
                         ' Leaves the scan of this item's stored rows once as many items are
                         ' checked as the user has rows.
@@ -65,14 +65,14 @@ Public Class FormWidgetSetting
                 ' the full table layout.
                 .Clear()
                 .Columns("qWidgetType").Caption = "K"
-                Dim tmpl As String
+                Dim itemText As String
                 For i = 0 To ChkWidget.CheckedItems.Count - 1
                     For i1 As Integer = 0 To ChkWidget.Items.Count - 1
                         ' Each checked text is matched against every item text, so duplicate
                         ' descriptions add one row per match.
-                        tmpl = ChkWidget.Items(i1).ToString()
-                        Dim tmpt = ChkWidget.CheckedItems(i).ToString()
-                        If tmpl = tmpt Then
+                        itemText = ChkWidget.Items(i1).ToString()
+                        Dim checkedText = ChkWidget.CheckedItems(i).ToString()
+                        If itemText = checkedText Then
                             Dim dr As DataRow = dtWidgetUser.NewRow
                             dr("U_ID") = FendarenServiceRef.SecurityManager.CurrentUser.U_ID
                             dr("qWidgetType") = ar(i1)
