@@ -103,23 +103,23 @@ Public Class FormACPricingRecord
     Private Sub gvParam_CellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles gvParam.CellValueChanged
         If e.Column.FieldName = "Values" Then
             ' Reads the focused row, which relies on the edited row being the focused one.
-            Dim stgstr = gvParam.GetFocusedRowCellValue(gvParam.Columns("Items")).ToString
+            Dim sFieldName = gvParam.GetFocusedRowCellValue(gvParam.Columns("Items")).ToString
             Dim bFund As Boolean = False
-            Select Case stgstr
+            Select Case sFieldName
                 Case MYLanguage.Stt_MngFeeRate
-                    stgstr = "MgtFeeRate"
+                    sFieldName = "MgtFeeRate"
                     bFund = True
                 Case MYLanguage.Stt_TrusteeFeeRate
-                    stgstr = "TrusteeFeeRate"
+                    sFieldName = "TrusteeFeeRate"
                     bFund = True
                 Case MYLanguage.Stt_Margin
-                    stgstr = "Margin"
+                    sFieldName = "Margin"
                     bFund = True
                 Case MYLanguage.Str_PriceRounding
-                    stgstr = "PubPriceRnding"
+                    sFieldName = "PubPriceRnding"
                     bFund = False
             End Select
-            SaveParamToACTrn(stgstr, CDbl(gvParam.GetFocusedRowCellValue(gvParam.Columns("Values"))), bFund)
+            SaveParamToACTrn(sFieldName, CDbl(gvParam.GetFocusedRowCellValue(gvParam.Columns("Values"))), bFund)
         End If
     End Sub
     Private Sub ApplyUIText()
