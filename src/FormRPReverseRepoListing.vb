@@ -185,9 +185,9 @@ Public Class FormRPReverseRepoListing
         Dim strFundCode As String = cmbFundCode.Text
 
         If rgRROD.Text = "REPO" Then
-            Dim strstrCashSecingInd = "RE"
+            Dim strProductType = "RE"
             Dim dtReverseRepoData As New RS_RadarBond.DsProBndBo.ReverseRepoREListingDataDataTable
-            dtReverseRepoData = FendarenServices.RadarBondService.GetReverseRepoREdata(dtPlacementDate, strFundCode, strstrCashSecingInd)
+            dtReverseRepoData = FendarenServices.RadarBondService.GetReverseRepoREdata(dtPlacementDate, strFundCode, strProductType)
 
             If dtReverseRepoData.Rows.Count > 0 Then
                 gcRecord.Enabled = True
