@@ -298,19 +298,19 @@ Public Class FormRAGProcessSequenceSDF
 
             ' Only the ID and the description change places. Sequence stays with the row position,
             ' so the numbering keeps following the grid order.
-            Dim o1 As Object = row1(sScriptID)
-            Dim o2 As Object = row2(sScriptID)
+            Dim value1 As Object = row1(sScriptID)
+            Dim value2 As Object = row2(sScriptID)
             ' The ID is parked on a temporary value first so that no two rows hold the same
             ' qScriptID at any moment. A unique constraint on that column would otherwise reject
             ' the swap.
-            row1(sScriptID) = o2 + "Temp"
-            row2(sScriptID) = o1
-            row1(sScriptID) = o2
+            row1(sScriptID) = value2 + "Temp"
+            row2(sScriptID) = value1
+            row1(sScriptID) = value2
 
-            o1 = row1(sScriptDesc)
-            o2 = row2(sScriptDesc)
-            row1(sScriptDesc) = o2
-            row2(sScriptDesc) = o1
+            value1 = row1(sScriptDesc)
+            value2 = row2(sScriptDesc)
+            row1(sScriptDesc) = value2
+            row2(sScriptDesc) = value1
 
             ' Focus follows the moved script so that repeated clicks keep moving it.
             view.FocusedRowHandle = hnd - 1
@@ -332,17 +332,17 @@ Public Class FormRAGProcessSequenceSDF
             If hnd < 0 OrElse hnd >= view.DataRowCount - 1 Then Return
             Dim row1 As DataRow = view.GetDataRow(hnd)
             Dim row2 As DataRow = view.GetDataRow(hnd + 1)
-            Dim o1 As Object = row1(sScriptID)
-            Dim o2 As Object = row2(sScriptID)
+            Dim value1 As Object = row1(sScriptID)
+            Dim value2 As Object = row2(sScriptID)
             ' This is the same temporary-value step as the move up, applied to the lower row.
-            row2(sScriptID) = o1 + "Temp"
-            row1(sScriptID) = o2
-            row2(sScriptID) = o1
+            row2(sScriptID) = value1 + "Temp"
+            row1(sScriptID) = value2
+            row2(sScriptID) = value1
 
-            o1 = row1(sScriptDesc)
-            o2 = row2(sScriptDesc)
-            row1(sScriptDesc) = o2
-            row2(sScriptDesc) = o1
+            value1 = row1(sScriptDesc)
+            value2 = row2(sScriptDesc)
+            row1(sScriptDesc) = value2
+            row2(sScriptDesc) = value1
 
             view.FocusedRowHandle = hnd + 1
             DTS.AcceptChanges()
