@@ -75,18 +75,18 @@ Public Class UcRAGCommChartSdf
         Try
             ' A handle of -1 or lower means no data row is focused, so nothing is deleted.
             If Grid_View.FocusedRowHandle > -1 Then
-                Dim ck As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qAgentComCategory"))
+                Dim agentComCategory As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qAgentComCategory"))
                 Dim rank As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("Rank"))
                 ' The effective date goes through CStr and CDate, so it relies on the current
                 ' culture reading back its own date text.
                 Dim effdate As Date = CDate(CStr(Grid_View.GetFocusedRowCellValue("EffectiveDate")))
                 Dim C_Asset As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qCommAssetClass"))
 
-                If MessageBox.Show("Confirm Delete Effective Date: " & effdate.ToString("dd-MMM-yyyy") & " - Agent Comm. Category: " & ck & " - Rank: " & rank & " - Comm. Asset Class: " & C_Asset & "?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                If MessageBox.Show("Confirm Delete Effective Date: " & effdate.ToString("dd-MMM-yyyy") & " - Agent Comm. Category: " & agentComCategory & " - Rank: " & rank & " - Comm. Asset Class: " & C_Asset & "?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     Dim dt As New RS_SDFCP.DsProAgyBo._AgentCommChartSdfDataTable
                     ' The primary key is category, effective date, rank and asset class. Rank is
                     ' held as a string, so CInt fails on a non-numeric rank.
-                    dt = FendarenServices.SDFCPService.GetCommChartByPrimaryKey(ck, effdate, CInt(rank), C_Asset)
+                    dt = FendarenServices.SDFCPService.GetCommChartByPrimaryKey(agentComCategory, effdate, CInt(rank), C_Asset)
                     ' Rows are only marked deleted here. UpdateAgentCommChart sends the deletions
                     ' to the server.
                     For Each dr As RS_SDFCP.DsProAgyBo._AgentCommChartSdfRow In dt
@@ -121,11 +121,11 @@ Public Class UcRAGCommChartSdf
         Try
             If Grid_View.FocusedRowHandle > -1 Then
                 Dim objChild As New FormRAGCommChartSdf
-                Dim ck As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qAgentComCategory"))
+                Dim agentComCategory As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qAgentComCategory"))
                 Dim rank As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("Rank"))
                 Dim effdate As Date = CDate(CStr(Grid_View.GetFocusedRowCellValue("EffectiveDate")))
                 Dim C_Asset As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qCommAssetClass"))
-                objChild.setCode(ck, rank, effdate, C_Asset)
+                objChild.setCode(agentComCategory, rank, effdate, C_Asset)
                 objChild.ShowDialog()
                 LoadGrid()
             End If
@@ -144,11 +144,11 @@ Public Class UcRAGCommChartSdf
             If Grid_View.FocusedRowHandle > -1 Then
 
                 Dim objChild As New FormRAGCommChartSdf
-                Dim ck As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qAgentComCategory"))
+                Dim agentComCategory As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qAgentComCategory"))
                 Dim rank As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("Rank"))
                 Dim effdate As Date = CDate(CStr(Grid_View.GetFocusedRowCellValue("EffectiveDate")))
                 Dim C_Asset As String = CStr(Grid_View.GetDataRow(Grid_View.FocusedRowHandle).Item("qCommAssetClass"))
-                objChild.setCode(ck, rank, effdate, C_Asset)
+                objChild.setCode(agentComCategory, rank, effdate, C_Asset)
                 objChild.ShowDialog()
                 LoadGrid()
 
