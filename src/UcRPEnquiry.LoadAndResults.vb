@@ -405,7 +405,7 @@ Partial Public Class UcRPEnquiry
                                                         ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) _
         Handles BackgroundWorkerData.RunWorkerCompleted
         Dim completedHandler As AsyncCompletedHandler
-        completedHandler = AddressOf hz
+        completedHandler = AddressOf PivotFieldsRetrieved
         If boolPivotOrGrid Then
             PivotGCResult.RetrieveFieldsAsync(PivotArea.RowArea, True, completedHandler)
         Else
@@ -434,7 +434,7 @@ Partial Public Class UcRPEnquiry
     ''' BackgroundWorkerData_RunWorkerCompleted, a chosen template's saved layout is restored, and
     ''' the row area is fitted.
     ''' </summary>
-    Private Sub hz(ByVal result As Object)
+    Private Sub PivotFieldsRetrieved(ByVal result As Object)
         If DsQuery.Tables.Count > 0 Then
             If CmbSelectType.SelectedIndex = 0 Then
                 Dim str As Stream = New MemoryStream(DTTemplate(0).PivotGridLayout)
