@@ -344,7 +344,7 @@ Partial Public Class UCRPUTFDealEntryScr
         End Try
     End Sub
 
-    Private Sub cmbE(sender As Object, e As EventArgs) Handles cmbEStockCode.EditValueChanged, cmbEFundCode.EditValueChanged
+    Private Sub cmbE_EditValueChanged(sender As Object, e As EventArgs) Handles cmbEStockCode.EditValueChanged, cmbEFundCode.EditValueChanged
         Try
             ' EditValue is Nothing when the lookup is cleared, so there is nothing to default.
             If IsNothing(sender.editvalue) Then Exit Sub
