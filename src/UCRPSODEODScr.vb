@@ -618,19 +618,18 @@ Public Class UcRPSODEODScr
     ''' <summary>
     ''' Lock unlock control
     ''' </summary>
-    Sub EnableControl(ByVal v_bLock As Boolean)
+    Sub EnableControl(ByVal v_bEnable As Boolean)
         Try
-            ' Despite the name, True enables the controls and False disables them.
-            BtnRun.Enabled = v_bLock
-            RadioGrpProcess.Enabled = v_bLock
-            CmbCycle.Enabled = v_bLock
-            ChkSkip.Enabled = v_bLock AndAlso Not (Convert.ToString(RadioGrpProcess.EditValue) = "EOD" AndAlso CBool(FendarenServices.UtilityService.GetCompanySetting("AutoSettleALLProduct")))
-            ChkSkip2.Enabled = v_bLock
-            BtnCheckHolding.Enabled = v_bLock
-            BtnCheckTran.Enabled = v_bLock
-            BtnTargetEOD.Enabled = v_bLock
-            BtnSecLossMonitoring.Enabled = v_bLock
-            BtnUploadFile.Enabled = v_bLock
+            BtnRun.Enabled = v_bEnable
+            RadioGrpProcess.Enabled = v_bEnable
+            CmbCycle.Enabled = v_bEnable
+            ChkSkip.Enabled = v_bEnable AndAlso Not (Convert.ToString(RadioGrpProcess.EditValue) = "EOD" AndAlso CBool(FendarenServices.UtilityService.GetCompanySetting("AutoSettleALLProduct")))
+            ChkSkip2.Enabled = v_bEnable
+            BtnCheckHolding.Enabled = v_bEnable
+            BtnCheckTran.Enabled = v_bEnable
+            BtnTargetEOD.Enabled = v_bEnable
+            BtnSecLossMonitoring.Enabled = v_bEnable
+            BtnUploadFile.Enabled = v_bEnable
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
