@@ -379,10 +379,10 @@ Public Class UcUTFBatchProcess
     'PURPOSE: Lock controls while running
     'PARAMETER: 
     '--------------------------------------------------------------
-    Public Sub EnableControl(ByVal v_bLock As Boolean)
+    Public Sub EnableControl(ByVal v_bEnable As Boolean)
         Try
-            BtnRun.Enabled = v_bLock
-            BtnCheckTran.Enabled = v_bLock
+            BtnRun.Enabled = v_bEnable
+            BtnCheckTran.Enabled = v_bEnable
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
