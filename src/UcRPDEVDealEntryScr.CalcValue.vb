@@ -64,14 +64,13 @@ Partial Public Class UcRPDEVDealEntryScr
                 ' With no data source or no selection, cost, gross and net all stay 0.
                 If Not IsNothing(dt) AndAlso Not vPrice.ItemIndex < 0 Then
                     If dt.Columns.Contains("CostSC") Then
-                        Dim sCostSC As Double
-                        ' Despite its name, sCostSC takes the lookup row's UnitFaceValue. Only its
-                        ' sign is used.
-                        sCostSC = dt(vPrice.ItemIndex)("UnitFaceValue")
+                        Dim dLookupUnitFaceValue As Double
+                        ' Only its sign is used.
+                        dLookupUnitFaceValue = dt(vPrice.ItemIndex)("UnitFaceValue")
                         dCost = dBrokerage + dClearingFee + dStampDuty + dLevy
                         ' For example, face 10 opened at 100 and closed at 105 with multiple 1 and
                         ' a positive sign gives gross 50. Net is gross less the fees.
-                        dGross = FendarenServices.UtilityService.CurrencyRound(dUnitFaceValue * (dCostPrice - dOpenPrice) * CDbl(DT_StockDetail(0)("fPriceMultiple")) * CInt(IIf(sCostSC < 0, -1, 1)), sCurrencyCode)
+                        dGross = FendarenServices.UtilityService.CurrencyRound(dUnitFaceValue * (dCostPrice - dOpenPrice) * CDbl(DT_StockDetail(0)("fPriceMultiple")) * CInt(IIf(dLookupUnitFaceValue < 0, -1, 1)), sCurrencyCode)
                         dNet = dGross - dCost
 
                     Else
