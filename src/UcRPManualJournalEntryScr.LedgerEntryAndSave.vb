@@ -55,7 +55,7 @@ Partial Public Class UcRPManualJournalEntryScr : Inherits DevExpress.XtraEditors
                         ' Only credits to accounts starting with "5" are checked against bank
                         ' cash, and only when negative bank balances are not allowed.
                         If (Strings.Left(CmbAccountCode.EditValue, 1) = "5") And (CmbLedgerType.SelectedIndex = 1) And sAllowNegativeBankBalance = "False" Then
-                            Dim dblCurDate As Double
+                            Dim dblBankBalance As Double
                             Dim diffEntry As Double = 0
 
                             ' Credits already in the grid for this account and currency are added
@@ -70,14 +70,12 @@ Partial Public Class UcRPManualJournalEntryScr : Inherits DevExpress.XtraEditors
                                 If obCredit IsNot DBNull.Value Then diffEntry += Convert.ToDouble(obCredit)
                             End If
 
-                            ' Despite its name, dblCurDate holds the bank balance returned for the
-                            ' fund, account and currency.
-                            dblCurDate = FendarenServices.AccountingService.GetFundBizDateBankBal(CmbFundCode.EditValue, CmbAccountCode.EditValue, CmbCurrency.EditValue)
+                            dblBankBalance = FendarenServices.AccountingService.GetFundBizDateBankBal(CmbFundCode.EditValue, CmbAccountCode.EditValue, CmbCurrency.EditValue)
 
                             ' This check runs before any row is added, so a refused line leaves
                             ' the grid unchanged.
-                            If dblCurDate < (Convert.ToDouble(calAmount.Value) + diffEntry) Then
-                                XtraMessageBox.Show("Unable to Add Ledger. Insufficient Cash Balance Detected! " & vbCrLf & CmbFundCode.EditValue & "- Available Cash: " & dblCurDate.ToString("N2"), "Insufficient Cash Balance", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            If dblBankBalance < (Convert.ToDouble(calAmount.Value) + diffEntry) Then
+                                XtraMessageBox.Show("Unable to Add Ledger. Insufficient Cash Balance Detected! " & vbCrLf & CmbFundCode.EditValue & "- Available Cash: " & dblBankBalance.ToString("N2"), "Insufficient Cash Balance", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Exit Sub
                             End If
                         End If
