@@ -366,7 +366,7 @@ Partial Public Class FormAgent
     ''' This runs on LostFocus, not on EditValueChanged, so eligibility is rebuilt and the dependent
     ''' combos are cleared every time focus leaves the agency code, even if the code is unchanged.
     ''' </summary>
-    Private Sub CmbAgencyCode_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbAgencyCode.LostFocus
+    Private Sub CmbAgencyCode_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbAgencyCode.LostFocus
         Try
 
             ' Commission category, agent group and branch are cleared whenever the agency code is

@@ -116,7 +116,7 @@ Public Class FormFormulaFee
         RM = Nothing
     End Sub
 
-    Private Sub ListParam_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListParam.DoubleClick
+    Private Sub ListParam_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListParam.DoubleClick
         Try
             Dim sValue As String
             Dim sFee As String
@@ -163,7 +163,7 @@ Public Class FormFormulaFee
 
     End Sub
 
-    Private Sub ListFunction_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListFunction.DoubleClick
+    Private Sub ListFunction_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListFunction.DoubleClick
         Try
             Dim sValue As String
             Dim sFee As String

@@ -236,7 +236,7 @@ Partial Public Class FormFundControlPerson
                         TxtOtherRelation.BackColor = Color.White
                     End If
                 Else
-                    ' Setting index 1 fires RadioGroup1_EditValueChanged, which disables and
+                    ' Setting index 1 fires RadioGroup1_SelectedIndexChanged, which disables and
                     ' clears the related name and relationship fields.
                     RadioGroup1.SelectedIndex = 1
                 End If
@@ -267,7 +267,7 @@ Partial Public Class FormFundControlPerson
     ''' check does not run. A duplicate code, or one equal to the principal code, stops the wizard
     ''' from moving on.
     ''' </summary>
-    Private Sub TxtControlPerson_ValidatingEditor(sender As Object, e As EventArgs) Handles TxtControlPerson.Validating
+    Private Sub TxtControlPerson_Validating(sender As Object, e As EventArgs) Handles TxtControlPerson.Validating
         Try
             If TxtControlPerson.Text <> "" Then
                 If m_ControlPerson = "" Then
@@ -295,7 +295,7 @@ Partial Public Class FormFundControlPerson
 
 
 
-    Private Sub RadioGroup1_EditValueChanged(sender As Object, e As EventArgs) Handles RadioGroup1.SelectedIndexChanged
+    Private Sub RadioGroup1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RadioGroup1.SelectedIndexChanged
         Try
             ' Index 0 means a related person exists. Any other index disables the related fields
             ' and empties them so no stale values remain.

@@ -167,7 +167,7 @@ Partial Public Class FormFundPrincipal
         End Try
     End Sub
 
-    Private Sub GridUTFControl_Click(sender As Object, e As EventArgs) Handles GridUTFControl.DoubleClick
+    Private Sub GridUTFControl_DoubleClick(sender As Object, e As EventArgs) Handles GridUTFControl.DoubleClick
         Try
             Dim FundPrincipal As New FormFundPrincipal
 
@@ -331,7 +331,7 @@ Partial Public Class FormFundPrincipal
         End Try
     End Sub
 
-    Private Sub GridDirectorControl_Click(sender As Object, e As EventArgs) Handles GridDirectorControl.DoubleClick
+    Private Sub GridDirectorControl_DoubleClick(sender As Object, e As EventArgs) Handles GridDirectorControl.DoubleClick
         Try
             Dim v_Fullname As String
             v_Fullname = Me.GridView5.GetRowCellDisplayText(GridView5.FocusedRowHandle, "Fullname")
@@ -443,7 +443,7 @@ Partial Public Class FormFundPrincipal
         End Try
     End Sub
 
-    Private Sub GridShareholderControl_Click(sender As Object, e As EventArgs) Handles GridShareholderControl.DoubleClick
+    Private Sub GridShareholderControl_DoubleClick(sender As Object, e As EventArgs) Handles GridShareholderControl.DoubleClick
         Try
             Dim v_Fullname As String
             v_Fullname = Me.GridView6.GetRowCellDisplayText(GridView6.FocusedRowHandle, "Fullname")
@@ -552,7 +552,7 @@ Partial Public Class FormFundPrincipal
         End Try
     End Sub
 
-    Private Sub GridSignatoryControl_Click(sender As Object, e As EventArgs) Handles GridSignatoryControl.DoubleClick
+    Private Sub GridSignatoryControl_DoubleClick(sender As Object, e As EventArgs) Handles GridSignatoryControl.DoubleClick
         Try
             Dim v_Fullname As String
             v_Fullname = Me.GridView7.GetRowCellDisplayText(GridView7.FocusedRowHandle, "Fullname")

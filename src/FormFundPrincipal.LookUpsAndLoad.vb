@@ -227,7 +227,7 @@ Partial Public Class FormFundPrincipal
     ''' Rejects an individual principal code already stored in aaAAAAmlaPrincipalSdf and holds the
     ''' page until a new code is entered.
     ''' </summary>
-    Private Sub TxtPrincipal_ValidatingEditor(sender As Object, e As System.EventArgs) Handles TxtPrincipal.Validating
+    Private Sub TxtPrincipal_Validating(sender As Object, e As System.EventArgs) Handles TxtPrincipal.Validating
         Try
 
             ' A disabled field is not checked, so AllowNext is left as it was.
@@ -262,7 +262,7 @@ Partial Public Class FormFundPrincipal
         End Try
     End Sub
 
-    Private Sub TxtJointApplicantPrincipal_ValidatingEditor(sender As Object, e As System.EventArgs) Handles TxtJointApplicantPrincipal.Validating
+    Private Sub TxtJointApplicantPrincipal_Validating(sender As Object, e As System.EventArgs) Handles TxtJointApplicantPrincipal.Validating
         Try
 
             If TxtJointApplicantPrincipal.Enabled = True Then
@@ -296,7 +296,7 @@ Partial Public Class FormFundPrincipal
     ''' <summary>
     ''' Same duplicate check as the individual code, gating the corporate page.
     ''' </summary>
-    Private Sub TxtCorporatePrincipal_ValidatingEditor(sender As Object, e As System.EventArgs) Handles TxtCorporatePrincipal.Validating
+    Private Sub TxtCorporatePrincipal_Validating(sender As Object, e As System.EventArgs) Handles TxtCorporatePrincipal.Validating
         Try
 
             If TxtCorporatePrincipal.Enabled = True Then

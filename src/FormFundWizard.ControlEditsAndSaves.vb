@@ -140,7 +140,7 @@ Partial Class FormFundWizard
     ''' Runs on Validated, so the check happens once focus leaves the prefix box with the value
     ''' accepted. A prefix containing a dash is rejected before any back-end lookup.
     ''' </summary>
-    Private Sub txtFundGLPrefix_EditValueChanged(sender As Object, e As EventArgs) Handles txtFundGLPrefix.Validated
+    Private Sub txtFundGLPrefix_Validated(sender As Object, e As EventArgs) Handles txtFundGLPrefix.Validated
         Dim _adsSDFTran As New RS_SDFTran.dsSDFTran.aaAAAFundSdfDataTable
         Dim _acFundCode As String
         Try
@@ -256,7 +256,7 @@ Partial Class FormFundWizard
     End Sub
 
 
-    Private Sub CmbBaseFund_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbBaseFund.EditValueChanged
+    Private Sub CmbBaseFund_EditValueChanged(sender As Object, e As EventArgs) Handles CmbBaseFund.EditValueChanged
         Try
             ' These checks are skipped while either handler above is restoring original values,
             ' which avoids a second warning.

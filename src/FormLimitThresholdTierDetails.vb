@@ -41,7 +41,7 @@ Public Class FormLimitThresholdTierDetails
                     ' back to the row that was loaded.
                     TxtTierID.Enabled = False
                     TxtAmount.Text = dtTierDetails(0).Amount
-                    TxtAmount_EditValueChanged(TxtAmount, EventArgs.Empty)
+                    TxtAmount_Leave(TxtAmount, EventArgs.Empty)
                     ChkTriggered.Checked = dtTierDetails(0).TriggerFlag
                     ChkActive.Checked = dtTierDetails(0).ActiveFlag
                 End If
@@ -51,7 +51,7 @@ Public Class FormLimitThresholdTierDetails
         End Try
     End Sub
 
-    Private Sub TxtAmount_EditValueChanged(sender As Object, e As EventArgs) Handles TxtAmount.Leave
+    Private Sub TxtAmount_Leave(sender As Object, e As EventArgs) Handles TxtAmount.Leave
         Try
             If TxtAmount.Text.Length > 0 Then
                 ' This runs when the box loses focus, so typing is not reformatted mid-entry.

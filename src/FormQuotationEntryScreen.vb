@@ -153,7 +153,7 @@ Public Class FormQuotationEntryScreen
         End Try
     End Sub
 
-    Private Sub TxtPrice_EditValueChanged(sender As Object, e As EventArgs) Handles txtPrice.Leave
+    Private Sub TxtPrice_Leave(sender As Object, e As EventArgs) Handles txtPrice.Leave
         Try
             If txtPrice.Text.Length > 0 Then
                 ' With 12 decimals, no leading zero and digit grouping, 1234.5 becomes

@@ -134,7 +134,7 @@ Public Class FormRadarStockFX
             End If
         End Try
     End Sub
-    Private Sub TxtFXNetProceed_EditValueChanged(sender As Object, e As EventArgs) Handles TxtFXNetProceed.Validated
+    Private Sub TxtFXNetProceed_Validated(sender As Object, e As EventArgs) Handles TxtFXNetProceed.Validated
         Try
             If IsNumeric(TxtFXNetProceed.Text) Then TxtFXNetProceed.Text = FormatNumber(TxtFXNetProceed.Text, 2, TriState.False, TriState.UseDefault, TriState.True)
         Catch ex As Exception

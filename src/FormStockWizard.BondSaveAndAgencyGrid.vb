@@ -175,7 +175,7 @@ Partial Public Class FormStockWizard
 
     End Function
 
-    Private Sub TxtBndIssuedSize_EditValueChanged(sender As Object, e As EventArgs) Handles TxtBndIssuedSize.Leave
+    Private Sub TxtBndIssuedSize_Leave(sender As Object, e As EventArgs) Handles TxtBndIssuedSize.Leave
 
         Try
             If Me.TxtBndIssuedSize.Text.Length <> 0 Then

@@ -186,7 +186,7 @@ Public Class UCRPGenCustodianFee
         End If
     End Sub
 
-    Private Sub cmbStockCode_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbStockCode.ProcessNewValue
+    Private Sub cmbStockCode_ProcessNewValue(ByVal sender As Object, ByVal e As EventArgs) Handles cmbStockCode.ProcessNewValue
         If cmbStockCode.Text <> "" Then
 
             LoadcmbStockCode(cmbStockCode.Text.ToString, "Top")

@@ -274,9 +274,9 @@ Public Class UCRPInvEvent
         End If
     End Sub
     ''' <summary>
-    ''' Despite its name, this handles ProcessNewValue; typed text is sent as the filter with "Top".
+    ''' Typed text is sent as the filter with "Top".
     ''' </summary>
-    Private Sub CmbProductType_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CmbProductType.ProcessNewValue
+    Private Sub CmbProductType_ProcessNewValue(ByVal sender As Object, ByVal e As EventArgs) Handles CmbProductType.ProcessNewValue
         If Me.CmbProductType.Text <> "" Then
             Me.LoadcmbProductType(Me.CmbProductType.Text.ToString, "Top")
         End If

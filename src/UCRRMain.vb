@@ -296,7 +296,7 @@ Public Class UcRRMain
         End Try
     End Sub
 
-    Private Sub TreeSDF_RightClick(sender As Object, e As TreeNodeMouseClickEventArgs) Handles TreeSDF.NodeMouseClick
+    Private Sub TreeSDF_NodeMouseClick(sender As Object, e As TreeNodeMouseClickEventArgs) Handles TreeSDF.NodeMouseClick
         If e.Node.Tag <> "0" Then
             If e.Button = MouseButtons.Right Then
                 sReportID = CStr(e.Node.Tag)

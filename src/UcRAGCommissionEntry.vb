@@ -213,8 +213,8 @@ Public Class UcRAGCommissionEntry
         SetUpqAgentCodeCombobox()
         SetUpCurrencyCombobox()
         AgentMiscCommTrnGridView.OptionsView.ShowGroupPanel = False
-        RemoveHandler AgentMiscCommTrnGridView.RowStyle, AddressOf AgentMiscCommTrnGridView_EditRowStyle
-        AddHandler AgentMiscCommTrnGridView.RowStyle, AddressOf AgentMiscCommTrnGridView_EditRowStyle
+        RemoveHandler AgentMiscCommTrnGridView.RowStyle, AddressOf AgentMiscCommTrnGridView_RowStyle
+        AddHandler AgentMiscCommTrnGridView.RowStyle, AddressOf AgentMiscCommTrnGridView_RowStyle
     End Sub
 
     Private Sub SetUpDeleteButton()
@@ -302,7 +302,7 @@ Public Class UcRAGCommissionEntry
         Next
     End Sub
 
-    Private Sub AgentMiscCommTrnGridView_EditRowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles AgentMiscCommTrnGridView.RowStyle
+    Private Sub AgentMiscCommTrnGridView_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles AgentMiscCommTrnGridView.RowStyle
 
         Try
 

@@ -428,7 +428,7 @@ Partial Public Class UcRPAd_HocGeneration
     ''' <summary>
     ''' Runs on Click, so the file dialog opens whenever the box is clicked.
     ''' </summary>
-    Private Sub CmbPath_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbPath.Click
+    Private Sub CmbPath_Click(sender As Object, e As EventArgs) Handles CmbPath.Click
         Dim path As New OpenFileDialog()
         path.Filter = "Excel Files|*.xls;*.xlsx;*.xlsm;*.csv"
         path.Multiselect = False

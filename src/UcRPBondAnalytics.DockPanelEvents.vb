@@ -433,7 +433,7 @@ Partial Public Class UcRPBondAnalytics
     End Sub
 #End Region
 
-    Private Sub txtCapitalInOut_EditValueChanged(sender As Object, e As EventArgs) Handles txtCapitalInOut.Validated
+    Private Sub txtCapitalInOut_Validated(sender As Object, e As EventArgs) Handles txtCapitalInOut.Validated
         Try
             If txtCapitalInOut.Text.Length <> 0 Then
                 ' FormatNumber uses two decimals, a leading zero and digit grouping, so

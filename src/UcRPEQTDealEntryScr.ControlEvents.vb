@@ -323,7 +323,7 @@ Partial Public Class UcRPEQTDealEntryScr
     ''' This runs on LostFocus, so fees are recalculated once the user leaves the field rather than
     ''' on every keystroke.
     ''' </summary>
-    Private Sub CalcUnitFaceValue_EditValueChanged(sender As Object, e As EventArgs) Handles CalcUnitFaceValue.LostFocus
+    Private Sub CalcUnitFaceValue_LostFocus(sender As Object, e As EventArgs) Handles CalcUnitFaceValue.LostFocus
         Try
             ' A new quantity invalidates any typed fee, so all fees go back to "I" and the pale
             ' colour before CalcValue runs.
@@ -352,7 +352,7 @@ Partial Public Class UcRPEQTDealEntryScr
         End Try
     End Sub
 
-    Private Sub TxtPrice_EditValueChanged(sender As Object, e As EventArgs) Handles TxtPrice.LostFocus
+    Private Sub TxtPrice_LostFocus(sender As Object, e As EventArgs) Handles TxtPrice.LostFocus
         Try
 
             ' A price change clears typed fees in the same way as a units change.

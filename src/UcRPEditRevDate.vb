@@ -195,7 +195,7 @@ Public Class UcRPEditRevDate
         End If
     End Sub
 
-    Private Sub cmbStockCode_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStockCode.ProcessNewValue
+    Private Sub cmbStockCode_ProcessNewValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStockCode.ProcessNewValue
         If cmbStockCode.Text <> "" Then
             LoadcmbStockCode(cmbStockCode.Text.ToString, "Top")
         End If
@@ -207,7 +207,7 @@ Public Class UcRPEditRevDate
         End If
     End Sub
 
-    Private Sub CmbProductType_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbProductType.ProcessNewValue
+    Private Sub CmbProductType_ProcessNewValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbProductType.ProcessNewValue
         If CmbProductType.Text <> "" Then
             LoadcmbProductType(CmbProductType.Text.ToString, "Top")
         End If

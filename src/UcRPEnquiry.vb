@@ -19,7 +19,7 @@ Partial Public Class UcRPEnquiry
 
 
 #Region "Parameter"
-    Private Sub picOkParameterBtn_EditValueChanged(sender As Object, e As EventArgs) Handles picOkParameterBtn.Click
+    Private Sub picOkParameterBtn_Click(sender As Object, e As EventArgs) Handles picOkParameterBtn.Click
         grdParam.RefreshDataSource()
         ' Adding grpParameter here moves it off the popup form and back onto this control. It is
         ' parked at (0, 200) behind the other controls until the popup needs it again.

@@ -336,7 +336,7 @@ Partial Public Class UcRPSimpleSettlement
     ''' Any product change drops the loaded rows and clears select-all, because the filters and bank
     ''' lookups depend on the product type.
     ''' </summary>
-    Private Sub CmbProductType_EditValueChanged1(sender As Object, e As EventArgs) Handles CmbProductType.EditValueChanged
+    Private Sub CmbProductType_EditValueChanged(sender As Object, e As EventArgs) Handles CmbProductType.EditValueChanged
         gcUnsettleTran.DataSource = Nothing
         btnListTran.Enabled = True
         btnRefresh.Enabled = True
@@ -344,10 +344,9 @@ Partial Public Class UcRPSimpleSettlement
         chkSelectAll.Checked = False
     End Sub
     ''' <summary>
-    ''' Despite its name, this handles ProcessNewValue. Text typed into the box reloads the list
-    ''' with "Top".
+    ''' Text typed into the box reloads the list with "Top".
     ''' </summary>
-    Private Sub CmbProductType_EditValueChanged(sender As Object, e As EventArgs) Handles CmbProductType.ProcessNewValue
+    Private Sub CmbProductType_ProcessNewValue(sender As Object, e As EventArgs) Handles CmbProductType.ProcessNewValue
         If cmbProductType.Text <> "" Then
             btnListTran.Enabled = True
             btnRefresh.Enabled = True

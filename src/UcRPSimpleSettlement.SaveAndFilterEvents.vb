@@ -357,7 +357,7 @@ Partial Public Class UcRPSimpleSettlement
         End If
     End Sub
 
-    Private Sub cmbStockCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbStockCode.ProcessNewValue
+    Private Sub cmbStockCode_ProcessNewValue(sender As Object, e As EventArgs) Handles cmbStockCode.ProcessNewValue
         If cmbStockCode.Text <> "" Then
             LoadcmbStockCode(cmbStockCode.Text.ToString, "Top")
         End If
@@ -370,7 +370,7 @@ Partial Public Class UcRPSimpleSettlement
         End If
     End Sub
 
-    Private Sub cmbFundGrp_EditValueChanged(sender As Object, e As EventArgs) Handles cmbFundGrp.ProcessNewValue
+    Private Sub cmbFundGrp_ProcessNewValue(sender As Object, e As EventArgs) Handles cmbFundGrp.ProcessNewValue
         If cmbFundGrp.Text <> "" Then
             LoadcmbFundGroup(cmbFundGrp.Text.ToString, "Top")
         End If
@@ -383,7 +383,7 @@ Partial Public Class UcRPSimpleSettlement
         End If
     End Sub
 
-    Private Sub cmbBroker_EditValueChanged(sender As Object, e As EventArgs) Handles cmbBroker.ProcessNewValue
+    Private Sub cmbBroker_ProcessNewValue(sender As Object, e As EventArgs) Handles cmbBroker.ProcessNewValue
         If cmbBroker.Text <> "" Then
             LoadcmbBroker(cmbBroker.Text.ToString, "Top")
         End If
@@ -393,7 +393,7 @@ Partial Public Class UcRPSimpleSettlement
             LoadcmbCPCode("%%", "")
         End If
     End Sub
-    Private Sub cmbCPCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbCPCode.ProcessNewValue
+    Private Sub cmbCPCode_ProcessNewValue(sender As Object, e As EventArgs) Handles cmbCPCode.ProcessNewValue
         If cmbCPCode.Text <> "" Then
             LoadcmbCPCode(cmbCPCode.Text.ToString, "Top")
         End If
@@ -406,7 +406,7 @@ Partial Public Class UcRPSimpleSettlement
         End If
     End Sub
 
-    Private Sub cmbPayMode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbPayMode.ProcessNewValue
+    Private Sub cmbPayMode_ProcessNewValue(sender As Object, e As EventArgs) Handles cmbPayMode.ProcessNewValue
 
         If cmbPayMode.Text <> "" Then
             LoadCmbPayMode(cmbPayMode.Text.ToString, "Top")

@@ -609,7 +609,7 @@ Public Class UcRSBLSettlement
         End If
     End Sub
 
-    Private Sub cmbStockCode_EditValueChanged(sender As Object, e As EventArgs) Handles cmbStockCode.ProcessNewValue
+    Private Sub cmbStockCode_ProcessNewValue(sender As Object, e As EventArgs) Handles cmbStockCode.ProcessNewValue
         If cmbStockCode.Text <> "" Then
 
             ' Typed text is sent as a search with "Top".
@@ -624,7 +624,7 @@ Public Class UcRSBLSettlement
         End If
     End Sub
 
-    Private Sub cmbBroker_EditValueChanged(sender As Object, e As EventArgs) Handles cmbBroker.ProcessNewValue
+    Private Sub cmbBroker_ProcessNewValue(sender As Object, e As EventArgs) Handles cmbBroker.ProcessNewValue
         If cmbBroker.Text <> "" Then
 
             LoadcmbBroker(cmbBroker.Text.ToString, "Top")

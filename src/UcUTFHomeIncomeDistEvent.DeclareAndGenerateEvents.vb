@@ -316,7 +316,7 @@ Partial Public Class UcUTFHomeIncomeDistEvent
     ''' <summary>
     ''' This runs on every text change, not only on validation, so each keystroke reloads the event.
     ''' </summary>
-    Private Sub CmbEventID_Validated(sender As Object, e As EventArgs) Handles cmbEventID.TextChanged
+    Private Sub CmbEventID_TextChanged(sender As Object, e As EventArgs) Handles cmbEventID.TextChanged
 
         Try
             Call LoadIncomeDistEvent()

@@ -198,7 +198,7 @@ Partial Public Class UcUTFHomeIncomeDistEvent
     ''' <summary>
     ''' This runs on every text change, so the stock name is looked up on each keystroke.
     ''' </summary>
-    Private Sub cmbManualStockCode_Validated(sender As Object, e As EventArgs) Handles cmbManualStockCode.TextChanged
+    Private Sub cmbManualStockCode_TextChanged(sender As Object, e As EventArgs) Handles cmbManualStockCode.TextChanged
         Try
             If cmbManualStockCode.Text = "" Then
                 MemoStockName.EditValue = ""
@@ -219,7 +219,7 @@ Partial Public Class UcUTFHomeIncomeDistEvent
     ''' <summary>
     ''' This runs on every text change, so the stock name is looked up on each keystroke.
     ''' </summary>
-    Private Sub cmbDailyStockCode_Validated(sender As Object, e As EventArgs) Handles cmbDailyStockCode.TextChanged
+    Private Sub cmbDailyStockCode_TextChanged(sender As Object, e As EventArgs) Handles cmbDailyStockCode.TextChanged
         Try
             If cmbDailyStockCode.Text = "" Then
                 MemoDailyStockName.EditValue = ""

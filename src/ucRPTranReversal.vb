@@ -161,7 +161,7 @@ Public Class UcRPTranReversal
       sender.showpopup()
     End If
   End Sub
-  Private Sub cmbStockCode_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStockCode.ProcessNewValue
+  Private Sub cmbStockCode_ProcessNewValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStockCode.ProcessNewValue
     If Me.cmbStockCode.Text <> "" Then
       LoadcmbStockCode(Me.cmbStockCode.Text.ToString, "Top")
       sender.showpopup()

@@ -191,7 +191,7 @@ Partial Public Class UcRSReAllocation
     ''' Both branches reset the special rate to zero, which means toggling the married deal discards
     ''' any rate already entered.
     ''' </summary>
-    Private Sub ChkMarriedDeal_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ChkMarriedDeal.CheckStateChanged
+    Private Sub ChkMarriedDeal_CheckStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ChkMarriedDeal.CheckStateChanged
         Try
             If ChkMarriedDeal.Checked Then
                 TxtSpecRate.Enabled = True
