@@ -241,11 +241,11 @@ Public Class FormInstructionFX
         End Try
     End Sub
     ''' <summary>
-    ''' Runs when any of the three fields loses focus, despite the name. It fills in the missing
-    ''' third figure only when exactly that figure is still blank. To have a figure recalculated,
-    ''' the dealer must clear it first.
+    ''' Runs when any of the three fields loses focus. It fills in the missing third figure only
+    ''' when exactly that figure is still blank. To have a figure recalculated, the dealer must
+    ''' clear it first.
     ''' </summary>
-    Private Sub TxtRetailAmt_EditValueChanged(sender As Object, e As EventArgs) Handles TxtRetailAmt1.LostFocus, TxtRetailExchangeRate.LostFocus, TxtRetailAmt2.LostFocus
+    Private Sub TxtRetailAmt_LostFocus(sender As Object, e As EventArgs) Handles TxtRetailAmt1.LostFocus, TxtRetailExchangeRate.LostFocus, TxtRetailAmt2.LostFocus
         Try
 
             ' Amount 1 is reformatted to 2 decimals with digit grouping before the figures below

@@ -650,10 +650,9 @@ Partial Public Class FormOnePortFolioMain
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler is wired to BtnRsSendDealInstruction and shows the dealing
-    ''' instruction form modally.
+    ''' Shows the dealing instruction form modally.
     ''' </summary>
-    Private Sub BtnRsPrintDealingInstruction_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnRsSendDealInstruction.ItemClick
+    Private Sub BtnRsSendDealInstruction_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnRsSendDealInstruction.ItemClick
         Try
             Dim frmRadarStockDealingInstruction As FormRadarStockDealingInstruction
             frmRadarStockDealingInstruction = New FormRadarStockDealingInstruction

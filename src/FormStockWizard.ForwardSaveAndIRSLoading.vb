@@ -18,11 +18,10 @@ Partial Public Class FormStockWizard
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Runs on every edit-value change of the three combos despite its name, and dispatches on the
-    ''' upper-cased control name, so renaming one of these controls silently stops its case from
-    ''' matching.
+    ''' Runs on every edit-value change of the three combos, and dispatches on the upper-cased
+    ''' control name, so renaming one of these controls silently stops its case from matching.
     ''' </summary>
-    Private Sub CmbFwdCurCode_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles cmbFwdHedgeCurr.EditValueChanged, cmbFwdSettleCurr.EditValueChanged, cmbFwdCPCode.EditValueChanged
+    Private Sub CmbFwdCurCode_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbFwdHedgeCurr.EditValueChanged, cmbFwdSettleCurr.EditValueChanged, cmbFwdCPCode.EditValueChanged
 
         Try
             Select Case UCase(sender.name)

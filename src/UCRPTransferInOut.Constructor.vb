@@ -50,8 +50,8 @@ Partial Public Class UcRPTransferInOut
             AddHandler cmbMasterID.ButtonPressed, AddressOf cmbControl_ButtonPressed
             AddHandler cmbMasterID.ProcessNewValue, AddressOf cmbControl_ProcessNewValue
 
-            ' Despite its name, this handler runs on EditValueChanged, so it also fires when the
-            ' value is set from code, not only on user selection.
+            ' This handler also runs on EditValueChanged, so it fires when the value is set from
+            ' code as well, not only on user selection.
             AddHandler rgTransferType.EditValueChanged, AddressOf rgTransferType_SelectedIndexChanged
             AddHandler cmbBankAccMM.ButtonPressed, AddressOf cmbControl_ButtonPressed
             AddHandler cmbBankAccMM.ProcessNewValue, AddressOf cmbControl_ProcessNewValue

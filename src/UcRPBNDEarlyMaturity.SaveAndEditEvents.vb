@@ -193,11 +193,10 @@ Partial Public Class UcRPBNDEarlyMaturity
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles only txtUnit changes, as does txt_EditValueChanged. The cost
-    ''' it writes raises txtCost.EditValueChanged, which then recomputes net proceed and gain from
-    ''' the new cost.
+    ''' This handles txtUnit changes, as does txt_EditValueChanged. The cost it writes raises
+    ''' txtCost.EditValueChanged, which then recomputes net proceed and gain from the new cost.
     ''' </summary>
-    Private Sub txtCost_EditValueChanged(sender As Object, e As EventArgs) Handles txtUnit.EditValueChanged
+    Private Sub txtUnit_EditValueChanged(sender As Object, e As EventArgs) Handles txtUnit.EditValueChanged
         Try
             If bCalc Then
                 Dim unit As Decimal = 0

@@ -115,10 +115,10 @@ Partial Public Class UcRPCashCapitalTrn
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this also runs when the date changes. It refreshes only the exchange rate
-    ''' and leaves the sales charge and its tax as they were.
+    ''' Runs when the fund code's Enabled state or the accounting date changes. It refreshes only
+    ''' the exchange rate and leaves the sales charge and its tax as they were.
     ''' </summary>
-    Private Sub cmbFundCode_EnabledChanged(sender As Object, e As EventArgs) Handles cmbFundCode.EnabledChanged, dtpAccountingDate.EditValueChanged
+    Private Sub RefreshExchangeRate(sender As Object, e As EventArgs) Handles cmbFundCode.EnabledChanged, dtpAccountingDate.EditValueChanged
         Try
             If cmbFundCode.EditValue <> "" AndAlso cmbCurrencyCode.EditValue <> "" Then
                 If rgType.SelectedIndex = 0 Then

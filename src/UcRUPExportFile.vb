@@ -134,9 +134,9 @@ Public Class UcRUPExportFile
 
 
     'Browse Path
-    Public Sub txtSelectPath_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSelectedPath.Click
-        ' Runs on Click despite its name. The dialog result is not checked, so a cancel writes
-        ' back whatever SelectedPath already held, empty on first use.
+    Public Sub txtSelectedPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSelectedPath.Click
+        ' The dialog result is not checked, so a cancel writes back whatever SelectedPath
+        ' already held, empty on first use.
         Try
             FolderBrowserDialog1.ShowDialog()
             txtSelectedPath.Text = FolderBrowserDialog1.SelectedPath
