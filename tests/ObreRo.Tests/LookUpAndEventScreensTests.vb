@@ -77,7 +77,7 @@ Public Class LookUpAndEventScreensTests
         Assert.Empty(Messages)
     End Sub
 
-    ' ---- Events of issue 17's screens ----
+    ' ---- Events of the look-up screens ----
 
     ' PORTFOLIO > Transaction > Derivative > Derivative Deal Entry Screen: Add is refused until a
     ' fund is chosen, then puts the futures deal in the grid with its purchase date and proceeds;

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraGrid
 Imports ObreRo
 
-' Jobs whose last step is a server operation that did nothing before (issue 36, part A), each driven
+' Jobs whose last step is a server operation that did nothing before, each driven
 ' through its screen as the ribbon handler creates it and checked in what the screen lists again.
 Public Class ServerOperationsATests
 
