@@ -1,5 +1,5 @@
-' The bond order screen opened by the ribbon handlers of FormOnePortFolioMain.5.vb (BOND page) and
-' FormOnePortFolioMain.6.vb (PRIVATE BANKING page), created as those handlers create it, against the
+' The bond order screen opened by the ribbon handlers of FormOnePortfolioMain.CashBondAndReportItems.vb (BOND page) and
+' FormOnePortfolioMain.LoanPropertyAndBankingItems.vb (PRIVATE BANKING page), created as those handlers create it, against the
 ' application server stand-in.
 Public Class BondOrderScreensTests
 

@@ -1,4 +1,4 @@
-' The equity event screens of the main form's handler file FormOnePortFolioMain.7.vb (contra trade
+' The equity event screens of the main form's handler file FormOnePortfolioMain.RibbonItemsAndNotifications.vb (contra trade
 ' tagging, corporate event split), created as their ribbon handlers create them, against the
 ' application server stand-in.
 Public Class EquityEventScreensTests

@@ -3,7 +3,7 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports FendarenServiceRef
 
-' The integration, fee and upload screens of the main form's handler files FormOnePortFolioMain.8.vb and FormOnePortFolioMain.9.vb (Bloomberg AIM,
+' The integration, fee and upload screens of the main form's handler files FormOnePortfolioMain.AgencyAndUtilityItems.vb and FormOnePortfolioMain.UTFAndUploadItems.vb (Bloomberg AIM,
 ' CyberBOS, payment file, FX wholesale deals, price reupload, lodgement, custodian fee, e-invoice,
 ' program investor and trustee uploads), created as their ribbon handlers create them, against the
 ' application server stand-in.

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
 
-' The rate derivative deal screens of FormOnePortFolioMain.4.vb (PORTFOLIO > Interest Rate Swap Deal
+' The rate derivative deal screens of FormOnePortfolioMain.StaticListsAndStockItems.vb (PORTFOLIO > Interest Rate Swap Deal
 ' Entry, Forward Rate Agreement), created as their ribbon handlers create them, against the
 ' application server stand-in: the allocation grid takes its columns and each fund's limits from
 ' IRSDTwithLimit, and a deal allocated to two funds is saved (listed among the swap deals).

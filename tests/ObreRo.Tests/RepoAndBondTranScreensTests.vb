@@ -1,5 +1,5 @@
 ' The reverse repo list and the bond multipurpose transaction screens, created as the ribbon
-' handlers of FormOnePortFolioMain.7.vb create them, against the application server stand-in.
+' handlers of FormOnePortfolioMain.RibbonItemsAndNotifications.vb create them, against the application server stand-in.
 Public Class RepoAndBondTranScreensTests
 
     <Fact>

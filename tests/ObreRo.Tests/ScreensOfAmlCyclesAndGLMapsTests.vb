@@ -5,8 +5,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports FendarenMultilingual
 Imports ObreRo
 
-' The screens that the ribbon handlers of the main form's files FormOnePortFolioMain.10.vb and
-' FormOnePortFolioMain.2.vb open, each created as its handler creates it, and the screens these open.
+' The screens that the ribbon handlers of the main form's files FormOnePortfolioMain.AMLAndPoolFundItems.vb and
+' FormOnePortfolioMain.FormEventsAndFXItems.vb open, each created as its handler creates it, and the screens these open.
 Public Class ScreensOfAmlCyclesAndGLMapsTests
 
     ' Under Mono a message box's Yes and OK buttons carry DialogResult.None (their click sets the

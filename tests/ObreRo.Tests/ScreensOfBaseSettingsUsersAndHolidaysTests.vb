@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
 Imports ObreRo
 
-' The screens that the ribbon handlers of FormOnePortFolioMain.3.vb open, each created as its handler
+' The screens that the ribbon handlers of FormOnePortfolioMain.SetupAndTransactionItems.vb open, each created as its handler
 ' creates it, driven through its own editors and buttons against the server stand-in.
 Public Class ScreensOfBaseSettingsUsersAndHolidaysTests
 

@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports ObreRo
 
 ' The bond deal entry screens and the stock security wizard that the ribbon handlers of
-' FormOnePortFolioMain.3.vb (and the BOND and PRIVATE BANKING pages) open, each created as its
+' FormOnePortfolioMain.SetupAndTransactionItems.vb (and the BOND and PRIVATE BANKING pages) open, each created as its
 ' handler creates it, driven through its own editors and buttons against the server stand-in.
 Public Class ScreensOfBondDealsAndStockWizardTests
 

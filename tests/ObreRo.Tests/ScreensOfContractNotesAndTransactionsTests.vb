@@ -3,7 +3,7 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports ObreRo
 
-' The transaction screens that the ribbon handlers of FormOnePortFolioMain.3.vb open, each created as its
+' The transaction screens that the ribbon handlers of FormOnePortfolioMain.SetupAndTransactionItems.vb open, each created as its
 ' handler creates it, driven through its own editors and buttons against the server stand-in.
 Public Class ScreensOfContractNotesAndTransactionsTests
 

@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports FendarenMultilingual
 Imports ObreRo
 
-' The screens opened by the ribbon handlers of FormOnePortFolioMain.4.vb, created as those handlers
+' The screens opened by the ribbon handlers of FormOnePortfolioMain.StaticListsAndStockItems.vb, created as those handlers
 ' create them, against the application server stand-in.
 Public Class ScreensOfEquityBrokersAndPricesTests
 

@@ -2,7 +2,7 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports ObreRo
 
-' The screens opened by the ribbon handlers of FormOnePortFolioMain.5.vb, each created as its handler
+' The screens opened by the ribbon handlers of FormOnePortfolioMain.CashBondAndReportItems.vb, each created as its handler
 ' creates it, driven as a user would, and checked against what the server stand-in holds.
 Public Class ScreensOfFundReportsAndSblTests
 

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraEditors
 Imports ObreRo
 
-' The screens the ribbon handlers of FormOnePortFolioMain.6.vb open, each created as its handler creates it.
+' The screens the ribbon handlers of FormOnePortfolioMain.LoanPropertyAndBankingItems.vb open, each created as its handler creates it.
 Public Class ScreensOfLoansPropertiesAndTradingLossTests
 
     Private Shared Function Listed(ByVal grid As GridUC, ByVal column As String) As List(Of String)

@@ -1,4 +1,4 @@
-' The screens opened by the ribbon handlers of FormOnePortFolioMain.7.vb, created as those handlers
+' The screens opened by the ribbon handlers of FormOnePortfolioMain.RibbonItemsAndNotifications.vb, created as those handlers
 ' create them, against the application server stand-in.
 Public Class ScreensOfReasonableChecksAndAuditLogsTests
 

@@ -1,4 +1,4 @@
-' More screens opened by the ribbon handlers of FormOnePortFolioMain.7.vb, created as those
+' More screens opened by the ribbon handlers of FormOnePortfolioMain.RibbonItemsAndNotifications.vb, created as those
 ' handlers create them, against the application server stand-in.
 Public Class ScreensOfSblBillingsAndOverviewsTests
 

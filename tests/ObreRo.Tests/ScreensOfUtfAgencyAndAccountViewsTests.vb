@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid
 Imports ObreRo
 
-' The screens that the ribbon handlers of FormOnePortfolioMain.8.vb open, each created as its handler
+' The screens that the ribbon handlers of FormOnePortfolioMain.AgencyAndUtilityItems.vb open, each created as its handler
 ' creates it, driven through its own editors and buttons against the server stand-in.
 Public Class ScreensOfUtfAgencyAndAccountViewsTests
 

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraEditors
 Imports FendarenServiceRef
 
-' The screens opened by the ribbon handlers of FormOnePortFolioMain.9.vb, each created as its handler
+' The screens opened by the ribbon handlers of FormOnePortfolioMain.UTFAndUploadItems.vb, each created as its handler
 ' creates it, driven through its own editors and buttons against the application server stand-in.
 Public Class ScreensOfUtfOrdersAndModelPortfoliosTests
 

@@ -1,6 +1,6 @@
 Imports ClosedXML.Excel
 
-' The UTF screens opened by the ribbon handlers of FormOnePortFolioMain.5.vb and .9.vb, created as
+' The UTF screens opened by the ribbon handlers of FormOnePortfolioMain.CashBondAndReportItems.vb and FormOnePortfolioMain.UTFAndUploadItems.vb, created as
 ' those handlers create them, against the application server stand-in.
 Public Class UtfScreensTests
 
