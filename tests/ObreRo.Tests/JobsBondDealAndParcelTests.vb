@@ -15,7 +15,7 @@ Public Class JobsBondDealAndParcelTests
         SignIn()
         Dim uc As New UcRBBondTransaction
         uc.set_Flag(False)
-        Dim remark As String = "Jobs56C deal " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim remark As String = "Bond deal " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim messagesAtSave As String() = Nothing, holdings As DataTable = Nothing
         OpenTab(uc, "Bond Deal Entry", Sub()
                                            Dim mode As ComboBoxEdit = Find(Of ComboBoxEdit)(uc, "CmbBndTranMode")
@@ -59,7 +59,7 @@ Public Class JobsBondDealAndParcelTests
         SignIn()
         Dim uc As New UcRBBondTransaction
         uc.set_Flag(True)
-        Dim remark As String = "Jobs56C sale " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim remark As String = "Bond sale " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim allocated As New List(Of List(Of String)), free As New List(Of Double), frozen As New List(Of Double), parcel As String = Nothing
         Dim sell = Sub(faceValue As String, saleRemark As String)
                        Find(Of ComboBoxEdit)(uc, "CmbBndTranMode").SelectedIndex = 1

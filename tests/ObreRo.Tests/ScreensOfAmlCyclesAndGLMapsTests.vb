@@ -154,7 +154,7 @@ Public Class ScreensOfAmlCyclesAndGLMapsTests
                                    accType.Text = "P10ACC"
                                    description.Focus()
                                    Application.DoEvents()
-                                   description.Text = "Piece ten equities"
+                                   description.Text = "Quoted equities"
                                    Find(Of TextEdit)(uc, "txtInvType").Text = "EQT"
                                    Find(Of TextEdit)(uc, "txtProdCode").Text = "2a"
                                    Assert.Contains(Class_EN_US.Str_InvalidProductTypeCode, Messages)
@@ -169,7 +169,7 @@ Public Class ScreensOfAmlCyclesAndGLMapsTests
                                    Press(uc, "btnCancel")
                                    Assert.Equal("", accType.Text)
                                End Sub)
-        Dim chart As DataRow() = AppServer.Store.Table("BoAAAGLChartSdf").Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("Description")) = "Piece ten equities").ToArray()
+        Dim chart As DataRow() = AppServer.Store.Table("BoAAAGLChartSdf").Rows.Cast(Of DataRow).Where(Function(r) Convert.ToString(r("Description")) = "Quoted equities").ToArray()
         Assert.Contains(chart, Function(r) CStr(r("qGLCode")) = "51025" AndAlso Not CBool(r("ValGL")))
         Assert.Contains(chart, Function(r) CStr(r("qGLCode")) = "53125" AndAlso CBool(r("ValGL")))
     End Sub

@@ -310,7 +310,7 @@ Public Class SdfServiceScreensTests
                     WhenShown(Of FormHolidayInfo)(Sub(f)
                                                       Press(f, "BtnOK")
                                                       Assert.True(f.Visible)
-                                                      Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtDescription").Text = "Piece twelve day"
+                                                      Find(Of DevExpress.XtraEditors.TextEdit)(f, "TxtDescription").Text = "Founders day"
                                                       Press(f, "BtnOK")
                                                   End Sub)
                     Dim day As Control = Find(Of Control)(oUC, "Pic_11_17")
@@ -324,8 +324,8 @@ Public Class SdfServiceScreensTests
                     marks.Add(CInt(Find(Of DevExpress.XtraEditors.PictureEdit)(oUC, "Pic_11_17").Tag) And 1)
                 End Sub)
         Assert.Equal({1, 0}, marks.ToArray())
-        Assert.Equal("Piece twelve day", shownDesc)
-        Dim saved As DataRow = StoreRows("aaAAAHolidaySdf", "HolidayDesc = 'Piece twelve day'").Single()
+        Assert.Equal("Founders day", shownDesc)
+        Dim saved As DataRow = StoreRows("aaAAAHolidaySdf", "HolidayDesc = 'Founders day'").Single()
         Assert.Equal("SGR", CStr(saved("qStateID")))
         Assert.Equal(New Date(year, 11, 17), CDate(saved("HolidayDate")))
     End Sub
