@@ -24,8 +24,8 @@ Namespace RS_AutoWizard
             Return Channel.GetGroups(aw_id)
         End Function
 
-        Public Function GetOptionByFieldID(ByVal p1 As Integer) As dsClAutoWizard._AutoWizardOptionDataTable Implements IAutoWizardService.GetOptionByFieldID
-            Return Channel.GetOptionByFieldID(p1)
+        Public Function GetOptionByFieldID(ByVal awf_id As Integer) As dsClAutoWizard._AutoWizardOptionDataTable Implements IAutoWizardService.GetOptionByFieldID
+            Return Channel.GetOptionByFieldID(awf_id)
         End Function
 
         Public Function GetAutoWizardTree() As dsClAutoWizard._AutoWizardTreeDataTable Implements IAutoWizardService.GetAutoWizardTree

@@ -12,7 +12,7 @@ Namespace RS_AutoWizard
         <OperationContract()>
         Function GetGroups(ByVal aw_id As String) As dsClAutoWizard._AutoWizardGroupDataTable
         <OperationContract()>
-        Function GetOptionByFieldID(ByVal p1 As Integer) As dsClAutoWizard._AutoWizardOptionDataTable
+        Function GetOptionByFieldID(ByVal awf_id As Integer) As dsClAutoWizard._AutoWizardOptionDataTable
         <OperationContract()>
         Function GetAutoWizardTree() As dsClAutoWizard._AutoWizardTreeDataTable
     End Interface

@@ -19,9 +19,9 @@ Namespace Services
             Return Rows(New dsClAutoWizard._AutoWizardGroupDataTable, "AWG_AW_ID", aw_id)
         End Function
 
-        Public Function GetOptionByFieldID(ByVal p1 As Integer) As dsClAutoWizard._AutoWizardOptionDataTable Implements IAutoWizardService.GetOptionByFieldID
+        Public Function GetOptionByFieldID(ByVal awf_id As Integer) As dsClAutoWizard._AutoWizardOptionDataTable Implements IAutoWizardService.GetOptionByFieldID
             ' The choices (title, value) of that look-up field.
-            Return ListRows(New dsClAutoWizard._AutoWizardOptionDataTable, "AWO_AWF_ID", p1)
+            Return ListRows(New dsClAutoWizard._AutoWizardOptionDataTable, "AWO_AWF_ID", awf_id)
         End Function
 
         Public Function GetAutoWizardTree() As dsClAutoWizard._AutoWizardTreeDataTable Implements IAutoWizardService.GetAutoWizardTree
