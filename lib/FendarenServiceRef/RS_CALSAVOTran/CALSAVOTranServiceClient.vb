@@ -12,8 +12,8 @@ Namespace RS_CALSAVOTran
             MyBase.New(binding, remoteAddress)
         End Sub
 
-        Public Function GetAmlaRelatedPartiesByPrincipalRpTypeFullname(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String) As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable Implements ICALSAVOTranService.GetAmlaRelatedPartiesByPrincipalRpTypeFullname
-            Return Channel.GetAmlaRelatedPartiesByPrincipalRpTypeFullname(p1, p2, p3)
+        Public Function GetAmlaRelatedPartiesByPrincipalRpTypeFullname(ByVal Principal As String, ByVal RpType As String, ByVal Fullname As String) As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable Implements ICALSAVOTranService.GetAmlaRelatedPartiesByPrincipalRpTypeFullname
+            Return Channel.GetAmlaRelatedPartiesByPrincipalRpTypeFullname(Principal, RpType, Fullname)
         End Function
 
         Public Sub UpdateAmlaRelatedParties(ByVal DT As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable) Implements ICALSAVOTranService.UpdateAmlaRelatedParties

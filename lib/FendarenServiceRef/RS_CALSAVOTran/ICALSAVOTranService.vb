@@ -6,7 +6,7 @@ Namespace RS_CALSAVOTran
     <ServiceContract()>
     Partial Public Interface ICALSAVOTranService
         <OperationContract()>
-        Function GetAmlaRelatedPartiesByPrincipalRpTypeFullname(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String) As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable
+        Function GetAmlaRelatedPartiesByPrincipalRpTypeFullname(ByVal Principal As String, ByVal RpType As String, ByVal Fullname As String) As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable
         <OperationContract()>
         Sub UpdateAmlaRelatedParties(ByVal DT As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable)
     End Interface

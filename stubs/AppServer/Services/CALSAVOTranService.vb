@@ -6,8 +6,8 @@ Namespace Services
     Partial Public Class CALSAVOTranService
         Implements ICALSAVOTranService
 
-        Public Function GetAmlaRelatedPartiesByPrincipalRpTypeFullname(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String) As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable Implements ICALSAVOTranService.GetAmlaRelatedPartiesByPrincipalRpTypeFullname
-            Return Rows(New dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable, "Principal", p1, "RpType", p2, "Fullname", p3)
+        Public Function GetAmlaRelatedPartiesByPrincipalRpTypeFullname(ByVal Principal As String, ByVal RpType As String, ByVal Fullname As String) As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable Implements ICALSAVOTranService.GetAmlaRelatedPartiesByPrincipalRpTypeFullname
+            Return Rows(New dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable, "Principal", Principal, "RpType", RpType, "Fullname", Fullname)
         End Function
 
         Public Sub UpdateAmlaRelatedParties(ByVal DT As dsCALSAVOTran.aaAAAAmlaRelatedPartiesDataTable) Implements ICALSAVOTranService.UpdateAmlaRelatedParties
