@@ -44,8 +44,8 @@ Namespace RS_CapitalService
             Return Channel.GetCYDATRAWithdrawalByBatchIDNStatus(BatchNum, Status)
         End Function
 
-        Public Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal arg1 As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDStatusCurrency
-            Return Channel.GetCYDATRAWithdrawalByBatchIDStatusCurrency(BatchNum, arg1, SettCurr, PayCurr)
+        Public Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal Status As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDStatusCurrency
+            Return Channel.GetCYDATRAWithdrawalByBatchIDStatusCurrency(BatchNum, Status, SettCurr, PayCurr)
         End Function
 
         Public Function GetCYDATRAWithdrawalByBatchIDToProcess(ByVal qBatchID As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDToProcess
@@ -64,12 +64,12 @@ Namespace RS_CapitalService
             Channel.UploadCYDATRAWithdrawalFinal(Capital, ceBankRate, ceCounterRate, ceClientRate, FundCode, CounterParty)
         End Sub
 
-        Public Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) Implements ICapitalService.WithdrawalApproveReject
-            Channel.WithdrawalApproveReject(Capital, arg1)
+        Public Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal Status As String) Implements ICapitalService.WithdrawalApproveReject
+            Channel.WithdrawalApproveReject(Capital, Status)
         End Sub
 
-        Public Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) As Boolean Implements ICapitalService.WithdrawalRequestApproveReject
-            Return Channel.WithdrawalRequestApproveReject(Capital, arg1)
+        Public Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal Status As String) As Boolean Implements ICapitalService.WithdrawalRequestApproveReject
+            Return Channel.WithdrawalRequestApproveReject(Capital, Status)
         End Function
 
     End Class

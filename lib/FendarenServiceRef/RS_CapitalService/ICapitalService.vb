@@ -22,7 +22,7 @@ Namespace RS_CapitalService
         <OperationContract()>
         Function GetCYDATRAWithdrawalByBatchIDNStatus(ByVal BatchNum As String, ByVal Status As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable
         <OperationContract()>
-        Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal arg1 As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable
+        Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal Status As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable
         <OperationContract()>
         Function GetCYDATRAWithdrawalByBatchIDToProcess(ByVal qBatchID As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable
         <OperationContract()>
@@ -32,9 +32,9 @@ Namespace RS_CapitalService
         <OperationContract()>
         Sub UploadCYDATRAWithdrawalFinal(ByVal Capital As DataTable, ByVal ceBankRate As String, ByVal ceCounterRate As String, ByVal ceClientRate As String, ByVal FundCode As String, ByVal CounterParty As String)
         <OperationContract()>
-        Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal arg1 As String)
+        Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal Status As String)
         <OperationContract()>
-        Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) As Boolean
+        Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal Status As String) As Boolean
     End Interface
 
 End Namespace

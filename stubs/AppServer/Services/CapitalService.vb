@@ -54,9 +54,9 @@ Namespace Services
             Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum), "Status", KeyOrAll(Status))
         End Function
 
-        Public Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal arg1 As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDStatusCurrency
+        Public Function GetCYDATRAWithdrawalByBatchIDStatusCurrency(ByVal BatchNum As String, ByVal Status As String, ByVal SettCurr As String, ByVal PayCurr As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDStatusCurrency
             ' The batch's withdrawals at the status asked (the final process form asks for A, waiting final upload) in the currencies chosen.
-            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum), "Status", KeyOrAll(arg1), "SettCurr", KeyOrAll(SettCurr), "PayCurr", KeyOrAll(PayCurr))
+            Return ListRows(New DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable, "qBatchID", KeyOrAll(BatchNum), "Status", KeyOrAll(Status), "SettCurr", KeyOrAll(SettCurr), "PayCurr", KeyOrAll(PayCurr))
         End Function
 
         Public Function GetCYDATRAWithdrawalByBatchIDToProcess(ByVal qBatchID As String) As DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable Implements ICapitalService.GetCYDATRAWithdrawalByBatchIDToProcess
@@ -102,11 +102,11 @@ Namespace Services
             Next
         End Sub
 
-        Public Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) Implements ICapitalService.WithdrawalApproveReject
+        Public Sub WithdrawalApproveReject(ByVal Capital As DataTable, ByVal Status As String) Implements ICapitalService.WithdrawalApproveReject
             Save(Capital)
         End Sub
 
-        Public Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal arg1 As String) As Boolean Implements ICapitalService.WithdrawalRequestApproveReject
+        Public Function WithdrawalRequestApproveReject(ByVal Capital As DataTable, ByVal Status As String) As Boolean Implements ICapitalService.WithdrawalRequestApproveReject
             Save(Capital)
             Return True
         End Function
