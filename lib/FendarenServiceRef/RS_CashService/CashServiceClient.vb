@@ -100,8 +100,8 @@ Namespace RS_CashService
             Return Channel.GetCshHoldingForNorrotor(qFundCode, qCPCode, TradeDate, MaturityDate, MaturityPrinciple, InterestRate)
         End Function
 
-        Public Function GetFoCshBankDetail(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements ICashService.GetFoCshBankDetail
-            Return Channel.GetFoCshBankDetail(arg0, Currency)
+        Public Function GetFoCshBankDetail(ByVal FundCode As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements ICashService.GetFoCshBankDetail
+            Return Channel.GetFoCshBankDetail(FundCode, Currency)
         End Function
 
         Public Function GetMarginByqFacilityID(ByVal qFacilityId As String) As DsProGenBo.BoAAAManualJournalTrnDataTable Implements ICashService.GetMarginByqFacilityID
@@ -120,12 +120,12 @@ Namespace RS_CashService
             Return Channel.GetOmnibusGroupingList(g_CurrentCompanyID, BizDate, FundCode)
         End Function
 
-        Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal arg0 As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ICashService.GetPositionTrnByqTrnCodeqMasterID
-            Return Channel.GetPositionTrnByqTrnCodeqMasterID(arg0, qMasterID)
+        Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal qTrnCode As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ICashService.GetPositionTrnByqTrnCodeqMasterID
+            Return Channel.GetPositionTrnByqTrnCodeqMasterID(qTrnCode, qMasterID)
         End Function
 
-        Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal arg1 As String, ByVal Trade As Date) As DataTable Implements ICashService.GetPositionTrnbyTrnCodeFundCodeTradeDate
-            Return Channel.GetPositionTrnbyTrnCodeFundCodeTradeDate(FundCode, arg1, Trade)
+        Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal TrnCode As String, ByVal Trade As Date) As DataTable Implements ICashService.GetPositionTrnbyTrnCodeFundCodeTradeDate
+            Return Channel.GetPositionTrnbyTrnCodeFundCodeTradeDate(FundCode, TrnCode, Trade)
         End Function
 
         Public Function GetTransactionbyGroupID(ByVal ParcelID As String) As DsProCshBo.BoAAAPositionTrnDataTable Implements ICashService.GetTransactionbyGroupID
@@ -164,8 +164,8 @@ Namespace RS_CashService
             Return Channel.ReverseReverseRepoRecord(EventTrxId, FacilityId, ceBackDate, ceBackDate2)
         End Function
 
-        Public Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal arg1 As String, ByVal Currency As String) As Boolean Implements ICashService.SaveFundBankDetail
-            Return Channel.SaveFundBankDetail(BankDetail, arg1, Currency)
+        Public Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal FundCode As String, ByVal Currency As String) As Boolean Implements ICashService.SaveFundBankDetail
+            Return Channel.SaveFundBankDetail(BankDetail, FundCode, Currency)
         End Function
 
         Public Function SellBA(ByVal EventTrxID As String, ByVal AccDate As Date, ByVal BuyYTM As Double, ByVal ValueDate As Date, ByVal FinancialInstitutionCode As String, ByVal Desc As String) As Boolean Implements ICashService.SellBA

@@ -50,7 +50,7 @@ Namespace RS_CashService
         <OperationContract()>
         Function GetCshHoldingForNorrotor(ByVal qFundCode As String, ByVal qCPCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal MaturityPrinciple As String, ByVal InterestRate As String) As DsProGenBo.BoAAAPositionMstHstDataTable
         <OperationContract()>
-        Function GetFoCshBankDetail(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable
+        Function GetFoCshBankDetail(ByVal FundCode As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable
         <OperationContract()>
         Function GetMarginByqFacilityID(ByVal qFacilityId As String) As DsProGenBo.BoAAAManualJournalTrnDataTable
         <OperationContract()>
@@ -60,9 +60,9 @@ Namespace RS_CashService
         <OperationContract()>
         Function GetOmnibusGroupingList(ByVal g_CurrentCompanyID As String, ByVal BizDate As Date, ByVal FundCode As String) As DsProCshBo.pBoCshOmnibusGroupSelectDataTable
         <OperationContract()>
-        Function GetPositionTrnByqTrnCodeqMasterID(ByVal arg0 As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable
+        Function GetPositionTrnByqTrnCodeqMasterID(ByVal qTrnCode As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable
         <OperationContract()>
-        Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal arg1 As String, ByVal Trade As Date) As DataTable
+        Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal TrnCode As String, ByVal Trade As Date) As DataTable
         <OperationContract()>
         Function GetTransactionbyGroupID(ByVal ParcelID As String) As DsProCshBo.BoAAAPositionTrnDataTable
         <OperationContract()>
@@ -82,7 +82,7 @@ Namespace RS_CashService
         <OperationContract()>
         Function ReverseReverseRepoRecord(ByVal EventTrxId As String, ByVal FacilityId As String, ByVal ceBackDate As Boolean, ByVal ceBackDate2 As Boolean) As Boolean
         <OperationContract()>
-        Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal arg1 As String, ByVal Currency As String) As Boolean
+        Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal FundCode As String, ByVal Currency As String) As Boolean
         <OperationContract()>
         Function SellBA(ByVal EventTrxID As String, ByVal AccDate As Date, ByVal BuyYTM As Double, ByVal ValueDate As Date, ByVal FinancialInstitutionCode As String, ByVal Desc As String) As Boolean
         <OperationContract()>

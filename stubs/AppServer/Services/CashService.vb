@@ -196,8 +196,8 @@ Namespace Services
             Return Filtered(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", qFundCode, "qCPCode", qCPCode)
         End Function
 
-        Public Function GetFoCshBankDetail(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements ICashService.GetFoCshBankDetail
-            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", Currency)
+        Public Function GetFoCshBankDetail(ByVal FundCode As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements ICashService.GetFoCshBankDetail
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(FundCode), "qCurrencyCode", Currency)
         End Function
 
         Public Function GetMarginByqFacilityID(ByVal qFacilityId As String) As DsProGenBo.BoAAAManualJournalTrnDataTable Implements ICashService.GetMarginByqFacilityID
@@ -217,11 +217,11 @@ Namespace Services
             Return Filtered(New DsProCshBo.pBoCshOmnibusGroupSelectDataTable, "qCompanyID", g_CurrentCompanyID, "qFundCode", FundCode)
         End Function
 
-        Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal arg0 As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ICashService.GetPositionTrnByqTrnCodeqMasterID
-            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qTrnCode", arg0, "qMasterID", qMasterID)
+        Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal qTrnCode As String, ByVal qMasterID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ICashService.GetPositionTrnByqTrnCodeqMasterID
+            Return Filtered(New DsProGenBo.BoAAAPositionTrnDataTable, "qTrnCode", qTrnCode, "qMasterID", qMasterID)
         End Function
 
-        Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal arg1 As String, ByVal Trade As Date) As DataTable Implements ICashService.GetPositionTrnbyTrnCodeFundCodeTradeDate
+        Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal FundCode As String, ByVal TrnCode As String, ByVal Trade As Date) As DataTable Implements ICashService.GetPositionTrnbyTrnCodeFundCodeTradeDate
             ' The fund's cash deals of the transaction code (HP: the banker's acceptances Cash Deal Entry books as cash
             ' events) traded on the date, as Cash Deal Entry's listing gives them, less those sold (SellBA); each with the
             ' amount paid as its purchase capital and cost, and its trade date as its value date.
@@ -230,7 +230,7 @@ Namespace Services
             result.Columns.Add("CostSC", GetType(Double))
             result.Columns.Add("ValueDate", GetType(Date))
             For Each row As DataRow In result.Rows
-                If Not Same(row("qTrnCode"), arg1) OrElse Sold(row("qEventTrxID")) Then
+                If Not Same(row("qTrnCode"), TrnCode) OrElse Sold(row("qEventTrxID")) Then
                     row.Delete()
                     Continue For
                 End If
@@ -303,7 +303,7 @@ Namespace Services
             Return True
         End Function
 
-        Public Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal arg1 As String, ByVal Currency As String) As Boolean Implements ICashService.SaveFundBankDetail
+        Public Function SaveFundBankDetail(ByVal BankDetail As DsProCshFo._FoCshBankDetailDataTable, ByVal FundCode As String, ByVal Currency As String) As Boolean Implements ICashService.SaveFundBankDetail
             ' The rows sent replace the cash flow details saved before for the currency.
             Dim saved As DataTable = Table("_FoCshBankDetail")
             SyncLock saved
