@@ -16,8 +16,8 @@ Namespace RS_Common
             Return Channel.GetAuditLogLastAladdinExportPOS(DtBizDate)
         End Function
 
-        Public Function GenerateAladdinDailyPositionFile(ByVal DtBizDate As Date, ByVal p2 As String) As Boolean Implements ICommonService.GenerateAladdinDailyPositionFile
-            Return Channel.GenerateAladdinDailyPositionFile(DtBizDate, p2)
+        Public Function GenerateAladdinDailyPositionFile(ByVal DtBizDate As Date, ByVal Msg As String) As Boolean Implements ICommonService.GenerateAladdinDailyPositionFile
+            Return Channel.GenerateAladdinDailyPositionFile(DtBizDate, Msg)
         End Function
 
         Public Function GetAuditLogLastBloombergImport(ByVal CSH As String, ByVal DtBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable Implements ICommonService.GetAuditLogLastBloombergImport
@@ -64,12 +64,12 @@ Namespace RS_Common
             Return Channel.GetAuditLogLastCyberBOS(GetBoBizDate)
         End Function
 
-        Public Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal p4 As String) Implements ICommonService.AddProcessLog
-            Channel.AddProcessLog(sodeod, p2, CmbCycle, p4)
+        Public Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal ModuleName As String) Implements ICommonService.AddProcessLog
+            Channel.AddProcessLog(sodeod, p2, CmbCycle, ModuleName)
         End Sub
 
-        Public Sub AuditLogManual(ByVal insert As String, ByVal p2 As String, ByVal p3 As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String) Implements ICommonService.AuditLogManual
-            Channel.AuditLogManual(insert, p2, p3, cyberbos, u_id, GetIPAddress)
+        Public Sub AuditLogManual(ByVal insert As String, ByVal TableName As String, ByVal StatementValues As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String) Implements ICommonService.AuditLogManual
+            Channel.AuditLogManual(insert, TableName, StatementValues, cyberbos, u_id, GetIPAddress)
         End Sub
 
         Public Function ExecuteSP(ByVal spName As String, ByVal paramList As String()) As DataSet Implements ICommonService.ExecuteSP

@@ -8,7 +8,7 @@ Namespace RS_Common
         <OperationContract()>
         Function GetAuditLogLastAladdinExportPOS(ByVal DtBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable
         <OperationContract()>
-        Function GenerateAladdinDailyPositionFile(ByVal DtBizDate As Date, ByVal p2 As String) As Boolean
+        Function GenerateAladdinDailyPositionFile(ByVal DtBizDate As Date, ByVal Msg As String) As Boolean
         <OperationContract()>
         Function GetAuditLogLastBloombergImport(ByVal CSH As String, ByVal DtBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable
         <OperationContract()>
@@ -32,9 +32,9 @@ Namespace RS_Common
         <OperationContract()>
         Function GetAuditLogLastCyberBOS(ByVal GetBoBizDate As Date) As dsSDFGeneral.aaAAAAuditLogDataTable
         <OperationContract()>
-        Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal p4 As String)
+        Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal ModuleName As String)
         <OperationContract()>
-        Sub AuditLogManual(ByVal insert As String, ByVal p2 As String, ByVal p3 As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String)
+        Sub AuditLogManual(ByVal insert As String, ByVal TableName As String, ByVal StatementValues As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String)
         <OperationContract()>
         Function ExecuteSP(ByVal spName As String, ByVal paramList As String()) As DataSet
         <OperationContract()>

@@ -14,7 +14,7 @@ Namespace Services
 
         ''' <summary>Writes the positions held on the date (fund, stock, units; traded by then and not matured before it)
         ''' to POS_yyyyMMdd.csv in the server's Aladdin folder under the temp folder, and logs the export.</summary>
-        Public Function GenerateAladdinDailyPositionFile(ByVal DtBizDate As Date, ByVal p2 As String) As Boolean Implements ICommonService.GenerateAladdinDailyPositionFile
+        Public Function GenerateAladdinDailyPositionFile(ByVal DtBizDate As Date, ByVal Msg As String) As Boolean Implements ICommonService.GenerateAladdinDailyPositionFile
             Dim held As DataTable = Rows(Store.Table("BoAAAPositionMstHst").Clone())
             Dim lines As New List(Of String) From {"FundCode,StockCode,Units"}
             For Each row As DataRow In held.Rows
@@ -96,13 +96,13 @@ Namespace Services
             Return RowsWhere(New dsSDFGeneral.aaAAAAuditLogDataTable, Function(r) Matches(r, {"Module", "CYBERBOS"}) AndAlso InRange(r, "ActionDate", GetBoBizDate, GetBoBizDate), "ActionDate DESC")
         End Function
 
-        Public Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal p4 As String) Implements ICommonService.AddProcessLog
+        Public Sub AddProcessLog(ByVal sodeod As String, ByVal p2 As Integer, ByVal CmbCycle As String, ByVal ModuleName As String) Implements ICommonService.AddProcessLog
             ' The process step logged (its process, status and description) where the audit log lists it.
-            Store.Insert("aaAAAAuditLog", "ActionType", "PROCESS", "TableName", sodeod, "StatementValues", CmbCycle, "Module", p4, "ActionDate", Date.Now)
+            Store.Insert("aaAAAAuditLog", "ActionType", "PROCESS", "TableName", sodeod, "StatementValues", CmbCycle, "Module", ModuleName, "ActionDate", Date.Now)
         End Sub
 
-        Public Sub AuditLogManual(ByVal insert As String, ByVal p2 As String, ByVal p3 As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String) Implements ICommonService.AuditLogManual
-            Store.Insert("aaAAAAuditLog", "ActionType", insert, "TableName", p2, "StatementValues", p3, "Module", cyberbos, "U_ID", u_id, "IP_Address", GetIPAddress, "ActionDate", Date.Now)
+        Public Sub AuditLogManual(ByVal insert As String, ByVal TableName As String, ByVal StatementValues As String, ByVal cyberbos As String, ByVal u_id As String, ByVal GetIPAddress As String) Implements ICommonService.AuditLogManual
+            Store.Insert("aaAAAAuditLog", "ActionType", insert, "TableName", TableName, "StatementValues", StatementValues, "Module", cyberbos, "U_ID", u_id, "IP_Address", GetIPAddress, "ActionDate", Date.Now)
         End Sub
 
         Public Function ExecuteSP(ByVal spName As String, ByVal paramList As String()) As DataSet Implements ICommonService.ExecuteSP
