@@ -30,7 +30,7 @@ Namespace RS_Lodgement
         <OperationContract()>
         Sub Lod_Main_Insert(ByVal DtAgentLod As DsProAgyBo.Lod_MainDataTable)
         <OperationContract()>
-        Sub Lod_Main_Delete(ByVal row As String, ByVal p2 As String, ByVal p3 As String)
+        Sub Lod_Main_Delete(ByVal row As String, ByVal AccPolicyNo As String, ByVal ProductCode As String)
         <OperationContract()>
         Sub Lod_TranUpload_Update(ByVal dt As DsProAgyBo.Lod_TranUploadDataTable)
         <OperationContract()>
@@ -38,7 +38,7 @@ Namespace RS_Lodgement
         <OperationContract()>
         Function Lod_TranUpload_Get(ByVal dtpUploadDateFr As String, ByVal dtpUploadDateTo As String, ByVal txtAccPolicyNo As String, ByVal CmbAgentCode As String, ByVal CmbFundGrp As String, ByVal CmbStockCode As String, ByVal cmbStatus As String) As DsProAgyBo.pvGetLodTranUploadPaidStatusDataTable
         <OperationContract()>
-        Sub Lod_TranUpload_Delete(ByVal p1 As Integer)
+        Sub Lod_TranUpload_Delete(ByVal LodID As Integer)
         <OperationContract()>
         Sub Lod_PerformReMatchingByID(ByVal vdt_DataSource As String)
     End Interface

@@ -60,8 +60,8 @@ Namespace RS_Lodgement
             Channel.Lod_Main_Insert(DtAgentLod)
         End Sub
 
-        Public Sub Lod_Main_Delete(ByVal row As String, ByVal p2 As String, ByVal p3 As String) Implements ILodgementService.Lod_Main_Delete
-            Channel.Lod_Main_Delete(row, p2, p3)
+        Public Sub Lod_Main_Delete(ByVal row As String, ByVal AccPolicyNo As String, ByVal ProductCode As String) Implements ILodgementService.Lod_Main_Delete
+            Channel.Lod_Main_Delete(row, AccPolicyNo, ProductCode)
         End Sub
 
         Public Sub Lod_TranUpload_Update(ByVal dt As DsProAgyBo.Lod_TranUploadDataTable) Implements ILodgementService.Lod_TranUpload_Update
@@ -76,8 +76,8 @@ Namespace RS_Lodgement
             Return Channel.Lod_TranUpload_Get(dtpUploadDateFr, dtpUploadDateTo, txtAccPolicyNo, CmbAgentCode, CmbFundGrp, CmbStockCode, cmbStatus)
         End Function
 
-        Public Sub Lod_TranUpload_Delete(ByVal p1 As Integer) Implements ILodgementService.Lod_TranUpload_Delete
-            Channel.Lod_TranUpload_Delete(p1)
+        Public Sub Lod_TranUpload_Delete(ByVal LodID As Integer) Implements ILodgementService.Lod_TranUpload_Delete
+            Channel.Lod_TranUpload_Delete(LodID)
         End Sub
 
         Public Sub Lod_PerformReMatchingByID(ByVal vdt_DataSource As String) Implements ILodgementService.Lod_PerformReMatchingByID

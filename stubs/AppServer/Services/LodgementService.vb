@@ -65,9 +65,9 @@ Namespace Services
             Save(DtAgentLod)
         End Sub
 
-        Public Sub Lod_Main_Delete(ByVal row As String, ByVal p2 As String, ByVal p3 As String) Implements ILodgementService.Lod_Main_Delete
+        Public Sub Lod_Main_Delete(ByVal row As String, ByVal AccPolicyNo As String, ByVal ProductCode As String) Implements ILodgementService.Lod_Main_Delete
             ' The agent's lodgement of the account/policy number and product (agent code, policy number, product code).
-            Delete("Lod_Main", "AgentCode", row, "AccPolicyNo", p2, "ProductCode", p3)
+            Delete("Lod_Main", "AgentCode", row, "AccPolicyNo", AccPolicyNo, "ProductCode", ProductCode)
         End Sub
 
         Public Sub Lod_TranUpload_Update(ByVal dt As DsProAgyBo.Lod_TranUploadDataTable) Implements ILodgementService.Lod_TranUpload_Update
@@ -113,8 +113,8 @@ Namespace Services
             Return result
         End Function
 
-        Public Sub Lod_TranUpload_Delete(ByVal p1 As Integer) Implements ILodgementService.Lod_TranUpload_Delete
-            Delete("pvGetLodTranUploadPaidStatus", "LodID", p1.ToString())
+        Public Sub Lod_TranUpload_Delete(ByVal LodID As Integer) Implements ILodgementService.Lod_TranUpload_Delete
+            Delete("pvGetLodTranUploadPaidStatus", "LodID", LodID.ToString())
         End Sub
 
         Public Sub Lod_PerformReMatchingByID(ByVal vdt_DataSource As String) Implements ILodgementService.Lod_PerformReMatchingByID
