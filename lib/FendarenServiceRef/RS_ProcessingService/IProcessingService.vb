@@ -22,7 +22,7 @@ Namespace RS_ProcessingService
         <OperationContract()>
         Sub BndBackDatedTranwithUpdateStatus(ByVal qFundCode As String, ByVal qStockCode As String, ByVal BndBuyTrnID As String, ByVal Cost As Double, ByVal Proceed As Double, ByVal FaceValue As Double, ByVal AccInt As Double, ByVal qTrnCode As String, ByVal TradeDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal Yield As Double, ByVal qCPCode As String, ByVal Price As Double, ByVal CrossTrade As String, ByVal qTranMethod As String, ByVal MmEditRemark As String, ByVal LCD As String, ByVal NCD As String, ByVal ExchgRateSF As Double, ByVal ParID As String, ByVal WSPrice As Double, ByVal WSYield As Double, ByVal WSProfit As String, ByVal WSSettledValue As Double, ByVal OtherFees As Double, ByVal qInstructionID As String, ByVal MaturityDate As Date, ByVal qInvType As String, ByVal qBndTrnID As String, ByVal p30 As Boolean, ByVal AutoIncomeWithdrawal As String)
         <OperationContract()>
-        Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal p1 As String, ByVal p2 As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal p6 As String, ByVal p7 As String, ByVal v_dblNewPrice As Double, ByVal p9 As Integer, ByVal p10 As Integer, ByVal Comment As String, ByVal p12 As String, ByVal p13 As String, ByVal p14 As Integer, ByVal p15 As Integer, ByVal p16 As String, ByVal p17 As String)
+        Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal StockCode As String, ByVal TrnCode As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal Yield As String, ByVal CounterParty As String, ByVal v_dblNewPrice As Double, ByVal CrossTrade As Integer, ByVal TranMethod As Integer, ByVal Comment As String, ByVal LCD As String, ByVal NCD As String, ByVal CalcPrice As Integer, ByVal CalcBuyYield As Integer, ByVal InstructionID As String, ByVal MaturityDate As String)
         <OperationContract()>
         Sub BondReDiminution(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ChkAccInt As Boolean)
         <OperationContract()>
@@ -52,9 +52,9 @@ Namespace RS_ProcessingService
         <OperationContract()>
         Sub FRXBatchUpload(ByVal DTFRX As DataTable, ByVal p1 As Boolean, ByVal False2 As Boolean)
         <OperationContract()>
-        Sub FRXEvent(ByVal DTFRX As DataTable, ByVal TranType As String, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal bcurr1 As String, ByVal bcurr2 As String, ByVal SettCurr As String, ByVal FI As String, ByVal retailrate As Double, ByVal qAttrib As String, ByVal AutoSettle As Boolean, ByVal p12 As String)
+        Sub FRXEvent(ByVal DTFRX As DataTable, ByVal TranType As String, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal bcurr1 As String, ByVal bcurr2 As String, ByVal SettCurr As String, ByVal FI As String, ByVal retailrate As Double, ByVal qAttrib As String, ByVal AutoSettle As Boolean, ByVal IsEdit As String)
         <OperationContract()>
-        Sub FRXEventMIDENO(ByVal DTFRX As DataTable, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal SettCurr As String, ByVal FI As String, ByVal stCurrSecCode As String, ByVal AutoSettle As Boolean, ByVal p8 As String)
+        Sub FRXEventMIDENO(ByVal DTFRX As DataTable, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal SettCurr As String, ByVal FI As String, ByVal stCurrSecCode As String, ByVal AutoSettle As Boolean, ByVal IsEdit As String)
         <OperationContract()>
         Sub FWDRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String)
         <OperationContract()>
@@ -62,9 +62,9 @@ Namespace RS_ProcessingService
         <OperationContract()>
         Function GenerateBloombergIntegrationUnits(ByVal Startdate As Date, ByVal Remarks As String) As Boolean
         <OperationContract()>
-        Sub GenerateBndCoupon(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal p5 As String)
+        Sub GenerateBndCoupon(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal FundCode As String)
         <OperationContract()>
-        Sub GenerateBndMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal p4 As String, ByVal p5 As String)
+        Sub GenerateBndMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal FundCode As String)
         <OperationContract()>
         Sub GenerateCurrencyShadow(ByVal FundCode As String, ByVal Startdate As Date)
         <OperationContract()>
@@ -78,7 +78,7 @@ Namespace RS_ProcessingService
         <OperationContract()>
         Sub GenFundAcrrualFee(ByVal FundGrp As String, ByVal Startdate As Date, ByVal EndDate As Date, ByVal PostJou As Boolean, ByRef TransCount As Integer)
         <OperationContract()>
-        Function GenPMEOMFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal PostJournal As Integer, ByVal p3 As String, ByVal EndDate2 As Date, ByVal p5 As String, ByVal FundCoID As String) As Boolean
+        Function GenPMEOMFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal PostJournal As Integer, ByVal WDLType As String, ByVal EndDate2 As Date, ByVal WDLAmt As String, ByVal FundCoID As String) As Boolean
         <OperationContract()>
         Sub GenSpecialCshMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal DTCshHst As DataTable)
         <OperationContract()>
@@ -92,7 +92,7 @@ Namespace RS_ProcessingService
         <OperationContract()>
         Sub IRSRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String)
         <OperationContract()>
-        Sub LNKEvent(ByVal DTLNK As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal StartSettleDate As Date, ByVal ExpiryDate As Date, ByVal CP As String, ByVal p9 As String, ByVal CurrencyPair As String, ByVal YTBank As Decimal, ByVal Remarks As String, ByVal p13 As Boolean, ByVal False2 As Boolean, ByVal StrikePrice As Decimal, ByVal SpotPrice As Decimal, ByVal PlaceAccDate As Date, ByVal MatAccDate As Date, ByVal ExpiryRate As Decimal, ByVal p20 As Decimal, ByVal p21 As String, ByVal ExcelBasis As Integer, ByVal ValCode As String, ByVal DerType As String, ByVal LNPrice As Decimal, ByRef Msg As String, ByVal FXConv As Boolean)
+        Sub LNKEvent(ByVal DTLNK As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal StartSettleDate As Date, ByVal ExpiryDate As Date, ByVal CP As String, ByVal SettCurrency As String, ByVal CurrencyPair As String, ByVal YTBank As Decimal, ByVal Remarks As String, ByVal p13 As Boolean, ByVal False2 As Boolean, ByVal StrikePrice As Decimal, ByVal SpotPrice As Decimal, ByVal PlaceAccDate As Date, ByVal MatAccDate As Date, ByVal ExpiryRate As Decimal, ByVal ParticipateRate As Decimal, ByVal UnderlyingAsset As String, ByVal ExcelBasis As Integer, ByVal ValCode As String, ByVal DerType As String, ByVal LNPrice As Decimal, ByRef Msg As String, ByVal FXConv As Boolean)
         <OperationContract()>
         Sub LoanEVT(ByVal EventID As String, ByVal MasterID As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal TradeDate2 As Date, ByVal LoanAccCode As String, ByVal FundCode As String, ByVal SCNetProceed As Decimal, ByVal TrnCode As String, ByVal PrincipalAmt As Decimal, ByVal IntRate As Double, ByVal InterestAmt As Decimal, ByVal PenaltyRate As Double, ByVal PenaltyAmt As Decimal, ByVal Expenses As Decimal, ByVal ExRate As Double, ByVal LPD As String, ByVal LDExpiryDate As Date, ByVal p19 As String, ByVal Remarks As String, ByVal ParcelID As String, ByVal p22 As Boolean)
         <OperationContract()>
@@ -144,7 +144,7 @@ Namespace RS_ProcessingService
         <OperationContract()>
         Sub SaveCashTransfer(ByVal TransferData As DataTable)
         <OperationContract()>
-        Sub SaveGSTPmt(ByVal DT As DataTable, ByVal p1 As Boolean, ByVal p2 As Integer, ByVal p3 As String)
+        Sub SaveGSTPmt(ByVal DT As DataTable, ByVal bNew As Boolean, ByVal p2 As Integer, ByVal p3 As String)
         <OperationContract()>
         Sub SaveIRSTrn(ByVal DTIRS As DataTable, ByVal GetIRSDerType As String, ByVal StockCode As String, ByVal TrnCode As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal PayDate As Date, ByVal MaturityDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal PurchaseDate As Date, ByVal CPCode As String, ByVal SettCurr As String, ByVal FixedRate As Decimal, ByVal ExcelBasis As Integer, ByVal Frequency As String, ByVal FloatIndex As String, ByVal FloatRate As Decimal, ByVal LCDFloatRate As Decimal, ByVal Remarks As String, ByVal ValCode As String, ByVal CRate As Decimal, ByVal CSwapRate As Decimal, ByVal CLCDRate As Decimal, ByVal CLCDSwapRate As Decimal, ByVal CFloatIndex As String, ByVal CSwapFloatIndex As String, ByVal IntInAdv As Boolean, ByVal TrnID As String)
         <OperationContract()>
@@ -164,7 +164,7 @@ Namespace RS_ProcessingService
         <OperationContract()>
         Sub UpdateBetaXls(ByVal p0 As String, ByVal p1 As String)
         <OperationContract()>
-        Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal p5 As String)
+        Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal AllowChanges As String)
         <OperationContract()>
         Sub UpdateInvestmentType(ByVal MasterId As String, ByVal Startdate As Date, ByVal Invtype As String, ByVal LabelCurrentInvtype As String)
         <OperationContract()>

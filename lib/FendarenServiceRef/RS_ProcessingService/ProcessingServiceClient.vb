@@ -44,8 +44,8 @@ Namespace RS_ProcessingService
             Channel.BndBackDatedTranwithUpdateStatus(qFundCode, qStockCode, BndBuyTrnID, Cost, Proceed, FaceValue, AccInt, qTrnCode, TradeDate, ValueDate, AccDate, Yield, qCPCode, Price, CrossTrade, qTranMethod, MmEditRemark, LCD, NCD, ExchgRateSF, ParID, WSPrice, WSYield, WSProfit, WSSettledValue, OtherFees, qInstructionID, MaturityDate, qInvType, qBndTrnID, p30, AutoIncomeWithdrawal)
         End Sub
 
-        Public Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal p1 As String, ByVal p2 As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal p6 As String, ByVal p7 As String, ByVal v_dblNewPrice As Double, ByVal p9 As Integer, ByVal p10 As Integer, ByVal Comment As String, ByVal p12 As String, ByVal p13 As String, ByVal p14 As Integer, ByVal p15 As Integer, ByVal p16 As String, ByVal p17 As String) Implements IProcessingService.BndSaveBackDatedTransactions
-            Channel.BndSaveBackDatedTransactions(BndTrading, p1, p2, ImpairDate, ImpairDate2, ImpairDate3, p6, p7, v_dblNewPrice, p9, p10, Comment, p12, p13, p14, p15, p16, p17)
+        Public Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal StockCode As String, ByVal TrnCode As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal Yield As String, ByVal CounterParty As String, ByVal v_dblNewPrice As Double, ByVal CrossTrade As Integer, ByVal TranMethod As Integer, ByVal Comment As String, ByVal LCD As String, ByVal NCD As String, ByVal CalcPrice As Integer, ByVal CalcBuyYield As Integer, ByVal InstructionID As String, ByVal MaturityDate As String) Implements IProcessingService.BndSaveBackDatedTransactions
+            Channel.BndSaveBackDatedTransactions(BndTrading, StockCode, TrnCode, ImpairDate, ImpairDate2, ImpairDate3, Yield, CounterParty, v_dblNewPrice, CrossTrade, TranMethod, Comment, LCD, NCD, CalcPrice, CalcBuyYield, InstructionID, MaturityDate)
         End Sub
 
         Public Sub BondReDiminution(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ChkAccInt As Boolean) Implements IProcessingService.BondReDiminution
@@ -104,12 +104,12 @@ Namespace RS_ProcessingService
             Channel.FRXBatchUpload(DTFRX, p1, False2)
         End Sub
 
-        Public Sub FRXEvent(ByVal DTFRX As DataTable, ByVal TranType As String, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal bcurr1 As String, ByVal bcurr2 As String, ByVal SettCurr As String, ByVal FI As String, ByVal retailrate As Double, ByVal qAttrib As String, ByVal AutoSettle As Boolean, ByVal p12 As String) Implements IProcessingService.FRXEvent
-            Channel.FRXEvent(DTFRX, TranType, TradeDate, SpotDate, CurrPair, bcurr1, bcurr2, SettCurr, FI, retailrate, qAttrib, AutoSettle, p12)
+        Public Sub FRXEvent(ByVal DTFRX As DataTable, ByVal TranType As String, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal bcurr1 As String, ByVal bcurr2 As String, ByVal SettCurr As String, ByVal FI As String, ByVal retailrate As Double, ByVal qAttrib As String, ByVal AutoSettle As Boolean, ByVal IsEdit As String) Implements IProcessingService.FRXEvent
+            Channel.FRXEvent(DTFRX, TranType, TradeDate, SpotDate, CurrPair, bcurr1, bcurr2, SettCurr, FI, retailrate, qAttrib, AutoSettle, IsEdit)
         End Sub
 
-        Public Sub FRXEventMIDENO(ByVal DTFRX As DataTable, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal SettCurr As String, ByVal FI As String, ByVal stCurrSecCode As String, ByVal AutoSettle As Boolean, ByVal p8 As String) Implements IProcessingService.FRXEventMIDENO
-            Channel.FRXEventMIDENO(DTFRX, TradeDate, SpotDate, CurrPair, SettCurr, FI, stCurrSecCode, AutoSettle, p8)
+        Public Sub FRXEventMIDENO(ByVal DTFRX As DataTable, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal SettCurr As String, ByVal FI As String, ByVal stCurrSecCode As String, ByVal AutoSettle As Boolean, ByVal IsEdit As String) Implements IProcessingService.FRXEventMIDENO
+            Channel.FRXEventMIDENO(DTFRX, TradeDate, SpotDate, CurrPair, SettCurr, FI, stCurrSecCode, AutoSettle, IsEdit)
         End Sub
 
         Public Sub FWDRevaluation(ByVal StockCycle As Integer, ByVal p1 As Integer, ByVal Startdate As Date, ByVal EndDate As Date, ByRef Msg As String, ByVal FundGroup As String, ByVal StockCode As String) Implements IProcessingService.FWDRevaluation
@@ -124,12 +124,12 @@ Namespace RS_ProcessingService
             Return Channel.GenerateBloombergIntegrationUnits(Startdate, Remarks)
         End Function
 
-        Public Sub GenerateBndCoupon(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal p5 As String) Implements IProcessingService.GenerateBndCoupon
-            Channel.GenerateBndCoupon(StockCycle, Msg, p2, Startdate, StockCode, p5)
+        Public Sub GenerateBndCoupon(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal FundCode As String) Implements IProcessingService.GenerateBndCoupon
+            Channel.GenerateBndCoupon(StockCycle, Msg, p2, Startdate, StockCode, FundCode)
         End Sub
 
-        Public Sub GenerateBndMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal p4 As String, ByVal p5 As String) Implements IProcessingService.GenerateBndMaturity
-            Channel.GenerateBndMaturity(StockCycle, Msg, p2, Startdate, p4, p5)
+        Public Sub GenerateBndMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal FundCode As String) Implements IProcessingService.GenerateBndMaturity
+            Channel.GenerateBndMaturity(StockCycle, Msg, p2, Startdate, StockCode, FundCode)
         End Sub
 
         Public Sub GenerateCurrencyShadow(ByVal FundCode As String, ByVal Startdate As Date) Implements IProcessingService.GenerateCurrencyShadow
@@ -156,8 +156,8 @@ Namespace RS_ProcessingService
             Channel.GenFundAcrrualFee(FundGrp, Startdate, EndDate, PostJou, TransCount)
         End Sub
 
-        Public Function GenPMEOMFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal PostJournal As Integer, ByVal p3 As String, ByVal EndDate2 As Date, ByVal p5 As String, ByVal FundCoID As String) As Boolean Implements IProcessingService.GenPMEOMFeeAccrual
-            Return Channel.GenPMEOMFeeAccrual(FundGrp, EndDate, PostJournal, p3, EndDate2, p5, FundCoID)
+        Public Function GenPMEOMFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal PostJournal As Integer, ByVal WDLType As String, ByVal EndDate2 As Date, ByVal WDLAmt As String, ByVal FundCoID As String) As Boolean Implements IProcessingService.GenPMEOMFeeAccrual
+            Return Channel.GenPMEOMFeeAccrual(FundGrp, EndDate, PostJournal, WDLType, EndDate2, WDLAmt, FundCoID)
         End Function
 
         Public Sub GenSpecialCshMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal DTCshHst As DataTable) Implements IProcessingService.GenSpecialCshMaturity
@@ -184,8 +184,8 @@ Namespace RS_ProcessingService
             Channel.IRSRevaluation(StockCycle, p1, Startdate, EndDate, Msg, FundGroup, StockCode)
         End Sub
 
-        Public Sub LNKEvent(ByVal DTLNK As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal StartSettleDate As Date, ByVal ExpiryDate As Date, ByVal CP As String, ByVal p9 As String, ByVal CurrencyPair As String, ByVal YTBank As Decimal, ByVal Remarks As String, ByVal p13 As Boolean, ByVal False2 As Boolean, ByVal StrikePrice As Decimal, ByVal SpotPrice As Decimal, ByVal PlaceAccDate As Date, ByVal MatAccDate As Date, ByVal ExpiryRate As Decimal, ByVal p20 As Decimal, ByVal p21 As String, ByVal ExcelBasis As Integer, ByVal ValCode As String, ByVal DerType As String, ByVal LNPrice As Decimal, ByRef Msg As String, ByVal FXConv As Boolean) Implements IProcessingService.LNKEvent
-            Channel.LNKEvent(DTLNK, ParcelID, TrnCode, StockCode, TradeDate, MaturityDate, StartSettleDate, ExpiryDate, CP, p9, CurrencyPair, YTBank, Remarks, p13, False2, StrikePrice, SpotPrice, PlaceAccDate, MatAccDate, ExpiryRate, p20, p21, ExcelBasis, ValCode, DerType, LNPrice, Msg, FXConv)
+        Public Sub LNKEvent(ByVal DTLNK As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal StartSettleDate As Date, ByVal ExpiryDate As Date, ByVal CP As String, ByVal SettCurrency As String, ByVal CurrencyPair As String, ByVal YTBank As Decimal, ByVal Remarks As String, ByVal p13 As Boolean, ByVal False2 As Boolean, ByVal StrikePrice As Decimal, ByVal SpotPrice As Decimal, ByVal PlaceAccDate As Date, ByVal MatAccDate As Date, ByVal ExpiryRate As Decimal, ByVal ParticipateRate As Decimal, ByVal UnderlyingAsset As String, ByVal ExcelBasis As Integer, ByVal ValCode As String, ByVal DerType As String, ByVal LNPrice As Decimal, ByRef Msg As String, ByVal FXConv As Boolean) Implements IProcessingService.LNKEvent
+            Channel.LNKEvent(DTLNK, ParcelID, TrnCode, StockCode, TradeDate, MaturityDate, StartSettleDate, ExpiryDate, CP, SettCurrency, CurrencyPair, YTBank, Remarks, p13, False2, StrikePrice, SpotPrice, PlaceAccDate, MatAccDate, ExpiryRate, ParticipateRate, UnderlyingAsset, ExcelBasis, ValCode, DerType, LNPrice, Msg, FXConv)
         End Sub
 
         Public Sub LoanEVT(ByVal EventID As String, ByVal MasterID As String, ByVal TradeDate As Date, ByVal AccDate As Date, ByVal SettleDate As Date, ByVal TradeDate2 As Date, ByVal LoanAccCode As String, ByVal FundCode As String, ByVal SCNetProceed As Decimal, ByVal TrnCode As String, ByVal PrincipalAmt As Decimal, ByVal IntRate As Double, ByVal InterestAmt As Decimal, ByVal PenaltyRate As Double, ByVal PenaltyAmt As Decimal, ByVal Expenses As Decimal, ByVal ExRate As Double, ByVal LPD As String, ByVal LDExpiryDate As Date, ByVal p19 As String, ByVal Remarks As String, ByVal ParcelID As String, ByVal p22 As Boolean) Implements IProcessingService.LoanEVT
@@ -288,8 +288,8 @@ Namespace RS_ProcessingService
             Channel.SaveCashTransfer(TransferData)
         End Sub
 
-        Public Sub SaveGSTPmt(ByVal DT As DataTable, ByVal p1 As Boolean, ByVal p2 As Integer, ByVal p3 As String) Implements IProcessingService.SaveGSTPmt
-            Channel.SaveGSTPmt(DT, p1, p2, p3)
+        Public Sub SaveGSTPmt(ByVal DT As DataTable, ByVal bNew As Boolean, ByVal p2 As Integer, ByVal p3 As String) Implements IProcessingService.SaveGSTPmt
+            Channel.SaveGSTPmt(DT, bNew, p2, p3)
         End Sub
 
         Public Sub SaveIRSTrn(ByVal DTIRS As DataTable, ByVal GetIRSDerType As String, ByVal StockCode As String, ByVal TrnCode As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal AccDate As Date, ByVal PayDate As Date, ByVal MaturityDate As Date, ByVal LCD As Date, ByVal NCD As Date, ByVal PurchaseDate As Date, ByVal CPCode As String, ByVal SettCurr As String, ByVal FixedRate As Decimal, ByVal ExcelBasis As Integer, ByVal Frequency As String, ByVal FloatIndex As String, ByVal FloatRate As Decimal, ByVal LCDFloatRate As Decimal, ByVal Remarks As String, ByVal ValCode As String, ByVal CRate As Decimal, ByVal CSwapRate As Decimal, ByVal CLCDRate As Decimal, ByVal CLCDSwapRate As Decimal, ByVal CFloatIndex As String, ByVal CSwapFloatIndex As String, ByVal IntInAdv As Boolean, ByVal TrnID As String) Implements IProcessingService.SaveIRSTrn
@@ -328,8 +328,8 @@ Namespace RS_ProcessingService
             Channel.UpdateBetaXls(p0, p1)
         End Sub
 
-        Public Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal p5 As String) Implements IProcessingService.UpdateBndLCDNCD
-            Channel.UpdateBndLCDNCD(StockCode, LCD, NCD, ReversalDate, ChangeStart, p5)
+        Public Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal AllowChanges As String) Implements IProcessingService.UpdateBndLCDNCD
+            Channel.UpdateBndLCDNCD(StockCode, LCD, NCD, ReversalDate, ChangeStart, AllowChanges)
         End Sub
 
         Public Sub UpdateInvestmentType(ByVal MasterId As String, ByVal Startdate As Date, ByVal Invtype As String, ByVal LabelCurrentInvtype As String) Implements IProcessingService.UpdateInvestmentType

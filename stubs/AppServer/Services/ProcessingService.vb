@@ -66,16 +66,16 @@ Namespace Services
             If Store.Find("qBndTrnID", "FoBndPositionTrn", "qBndTrnID", qBndTrnID) IsNot Nothing Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", qBndTrnID, "Uploaded", "T")
         End Sub
 
-        Public Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal p1 As String, ByVal p2 As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal p6 As String, ByVal p7 As String, ByVal v_dblNewPrice As Double, ByVal p9 As Integer, ByVal p10 As Integer, ByVal Comment As String, ByVal p12 As String, ByVal p13 As String, ByVal p14 As Integer, ByVal p15 As Integer, ByVal p16 As String, ByVal p17 As String) Implements IProcessingService.BndSaveBackDatedTransactions
+        Public Sub BndSaveBackDatedTransactions(ByVal BndTrading As DataTable, ByVal StockCode As String, ByVal TrnCode As String, ByVal ImpairDate As Date, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal Yield As String, ByVal CounterParty As String, ByVal v_dblNewPrice As Double, ByVal CrossTrade As Integer, ByVal TranMethod As Integer, ByVal Comment As String, ByVal LCD As String, ByVal NCD As String, ByVal CalcPrice As Integer, ByVal CalcBuyYield As Integer, ByVal InstructionID As String, ByVal MaturityDate As String) Implements IProcessingService.BndSaveBackDatedTransactions
             ' A back-dated impairment (BX) is booked on its date as a current one is (RadarBondService.BondEVT): each row's
             ' holding (BndBuyTrnID) with its units, the price, the proceeds and the gain realised, its parcel, rate and
             ' investment type.
-            If p2 = "BX" Then
+            If TrnCode = "BX" Then
                 Dim bonds As New RadarBondService()
                 For Each row As DataRow In BndTrading.Rows
-                    bonds.BondEVT(Text(row("BndBuyTrnID")), "", Text(row("qFundCode")), p1, ImpairDate, p2, "", Num(row("AllocateUnit")), Num(row("AllocateUnit")), v_dblNewPrice, p6,
-                                  Num(row("Proceed")), Num(row("Proceed")), Num(row("AccruedInt")), ImpairDate3, ImpairDate2, ImpairDate2, "", Text(row("ParcID")), 0, "0", 0, BizDate(0, 0), LastUser(), 0, p7, Comment,
-                                  p12, p13, Text(row("ExchangeRate")), 0, 0, 0, 0, 0, Text(row("qInvType")))
+                    bonds.BondEVT(Text(row("BndBuyTrnID")), "", Text(row("qFundCode")), StockCode, ImpairDate, TrnCode, "", Num(row("AllocateUnit")), Num(row("AllocateUnit")), v_dblNewPrice, Yield,
+                                  Num(row("Proceed")), Num(row("Proceed")), Num(row("AccruedInt")), ImpairDate3, ImpairDate2, ImpairDate2, "", Text(row("ParcID")), 0, "0", 0, BizDate(0, 0), LastUser(), 0, CounterParty, Comment,
+                                  LCD, NCD, Text(row("ExchangeRate")), 0, 0, 0, 0, 0, Text(row("qInvType")))
                 Next
                 Return
             End If
@@ -158,11 +158,11 @@ Namespace Services
             SaveSent(DTFRX)
         End Sub
 
-        Public Sub FRXEvent(ByVal DTFRX As DataTable, ByVal TranType As String, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal bcurr1 As String, ByVal bcurr2 As String, ByVal SettCurr As String, ByVal FI As String, ByVal retailrate As Double, ByVal qAttrib As String, ByVal AutoSettle As Boolean, ByVal p12 As String) Implements IProcessingService.FRXEvent
+        Public Sub FRXEvent(ByVal DTFRX As DataTable, ByVal TranType As String, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal bcurr1 As String, ByVal bcurr2 As String, ByVal SettCurr As String, ByVal FI As String, ByVal retailrate As Double, ByVal qAttrib As String, ByVal AutoSettle As Boolean, ByVal IsEdit As String) Implements IProcessingService.FRXEvent
             SaveSent(DTFRX)
         End Sub
 
-        Public Sub FRXEventMIDENO(ByVal DTFRX As DataTable, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal SettCurr As String, ByVal FI As String, ByVal stCurrSecCode As String, ByVal AutoSettle As Boolean, ByVal p8 As String) Implements IProcessingService.FRXEventMIDENO
+        Public Sub FRXEventMIDENO(ByVal DTFRX As DataTable, ByVal TradeDate As Date, ByVal SpotDate As Date, ByVal CurrPair As String, ByVal SettCurr As String, ByVal FI As String, ByVal stCurrSecCode As String, ByVal AutoSettle As Boolean, ByVal IsEdit As String) Implements IProcessingService.FRXEventMIDENO
             SaveSent(DTFRX)
         End Sub
 
@@ -180,11 +180,11 @@ Namespace Services
             Return True
         End Function
 
-        Public Sub GenerateBndCoupon(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal p5 As String) Implements IProcessingService.GenerateBndCoupon
+        Public Sub GenerateBndCoupon(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal FundCode As String) Implements IProcessingService.GenerateBndCoupon
             Msg = RunHoldings("GenerateBndCoupon", Startdate, Nothing, StockCode)
         End Sub
 
-        Public Sub GenerateBndMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal p4 As String, ByVal p5 As String) Implements IProcessingService.GenerateBndMaturity
+        Public Sub GenerateBndMaturity(ByVal StockCycle As Integer, ByRef Msg As String, ByVal p2 As String, ByVal Startdate As Date, ByVal StockCode As String, ByVal FundCode As String) Implements IProcessingService.GenerateBndMaturity
             Msg = RunHoldings("GenerateBndMaturity", Startdate, Nothing, Nothing)
         End Sub
 
@@ -225,7 +225,7 @@ Namespace Services
             TransCount = CountRows("aaAAAFundGrpAssignSdf", "qFundGrpCode", AllOr(FundGrp)) * Math.Max(1, CInt((EndDate.Date - Startdate.Date).TotalDays) + 1)
         End Sub
 
-        Public Function GenPMEOMFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal PostJournal As Integer, ByVal p3 As String, ByVal EndDate2 As Date, ByVal p5 As String, ByVal FundCoID As String) As Boolean Implements IProcessingService.GenPMEOMFeeAccrual
+        Public Function GenPMEOMFeeAccrual(ByVal FundGrp As String, ByVal EndDate As Date, ByVal PostJournal As Integer, ByVal WDLType As String, ByVal EndDate2 As Date, ByVal WDLAmt As String, ByVal FundCoID As String) As Boolean Implements IProcessingService.GenPMEOMFeeAccrual
             ' Plain stand-in: the month-end management fee accrual follows rules only the server holds; nothing is posted here.
             Return True
         End Function
@@ -260,7 +260,7 @@ Namespace Services
             Msg = RunHoldings("IRSRevaluation", Startdate, FundGroup, StockCode)
         End Sub
 
-        Public Sub LNKEvent(ByVal DTLNK As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal StartSettleDate As Date, ByVal ExpiryDate As Date, ByVal CP As String, ByVal p9 As String, ByVal CurrencyPair As String, ByVal YTBank As Decimal, ByVal Remarks As String, ByVal p13 As Boolean, ByVal False2 As Boolean, ByVal StrikePrice As Decimal, ByVal SpotPrice As Decimal, ByVal PlaceAccDate As Date, ByVal MatAccDate As Date, ByVal ExpiryRate As Decimal, ByVal p20 As Decimal, ByVal p21 As String, ByVal ExcelBasis As Integer, ByVal ValCode As String, ByVal DerType As String, ByVal LNPrice As Decimal, ByRef Msg As String, ByVal FXConv As Boolean) Implements IProcessingService.LNKEvent
+        Public Sub LNKEvent(ByVal DTLNK As DataTable, ByVal ParcelID As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal TradeDate As Date, ByVal MaturityDate As Date, ByVal StartSettleDate As Date, ByVal ExpiryDate As Date, ByVal CP As String, ByVal SettCurrency As String, ByVal CurrencyPair As String, ByVal YTBank As Decimal, ByVal Remarks As String, ByVal p13 As Boolean, ByVal False2 As Boolean, ByVal StrikePrice As Decimal, ByVal SpotPrice As Decimal, ByVal PlaceAccDate As Date, ByVal MatAccDate As Date, ByVal ExpiryRate As Decimal, ByVal ParticipateRate As Decimal, ByVal UnderlyingAsset As String, ByVal ExcelBasis As Integer, ByVal ValCode As String, ByVal DerType As String, ByVal LNPrice As Decimal, ByRef Msg As String, ByVal FXConv As Boolean) Implements IProcessingService.LNKEvent
             ' Each fund line of the linked note / DCI is booked as a deal of its own (a line loaded again from the listing,
             ' its qLnkTrnID, replaces its deal), which the deal listing reads back as the deal entry loads it, and as the
             ' fund's holding of the note in the derivative fund view (RadarDerivativeService.LNKHolding).
@@ -270,7 +270,7 @@ Namespace Services
                 Dim sEventID As String = If(Text(row("qLnkTrnID")) <> "", Text(row("qLnkTrnID")), NextNo("LNK"))
                 Dim face As Double = Num(row("PrincipalAmt")), invested As Double = Num(row("SettleAmount")), rate As Double = If(Num(row("ExchgRateSF")) > 0, Num(row("ExchgRateSF")), 1)
                 Upsert("pvBoAAAPositionTrnGetTrnMstExt", 1, "qEventTrxID", sEventID, "MasterBuyID", sEventID, "ParcelID", ParcelID, "qFundCode", row("qFundCode"), "qStockCode", StockCode, "qTrnCode", TrnCode, "qDerType", DerType,
-                       "qCPCode", CP, "SettCurrency", p9, "qCurrencyPair", CurrencyPair, "UnderlyingAsset", p21, "fPriceMultiple", p20, "TradeDate", TradeDate, "AccDate", PlaceAccDate, "PayDate", StartSettleDate, "MaturityDate", MaturityDate, "NCD", ExpiryDate,
+                       "qCPCode", CP, "SettCurrency", SettCurrency, "qCurrencyPair", CurrencyPair, "UnderlyingAsset", UnderlyingAsset, "fPriceMultiple", ParticipateRate, "TradeDate", TradeDate, "AccDate", PlaceAccDate, "PayDate", StartSettleDate, "MaturityDate", MaturityDate, "NCD", ExpiryDate,
                        "SecondPrincipal", face, "CostSC", invested, "UnitFaceValue", row("AltCurUFV"), "TranYTM", row("Yield"), "WSYTM", YTBank, "WSProfit", row("WSProfit"), "ExchgRateSF", rate, "UPFrCharRate", row("HandlingRate"),
                        "UPFrCharAmt", row("HandlingFee"), "CapValue", row("IntReceived"), "fTranRefPrice", StrikePrice, "WSPrice", SpotPrice, "TranPrice", LNPrice, "DayCountBasis", ExcelBasis, "ValCode", ValCode, "Remarks", Remarks, "ReversalFlag", 0)
                 RadarDerivativeService.LNKHolding(sEventID)
@@ -486,7 +486,7 @@ Namespace Services
         ''' without one gets the next "GST" number), the names sent mapped to the stored ones; Uploaded
         ''' is the row's status (0 pending, 1 uploaded, -1 cancelled: stamped with its cancel date).
         ''' </summary>
-        Public Sub SaveGSTPmt(ByVal DT As DataTable, ByVal p1 As Boolean, ByVal p2 As Integer, ByVal p3 As String) Implements IProcessingService.SaveGSTPmt
+        Public Sub SaveGSTPmt(ByVal DT As DataTable, ByVal bNew As Boolean, ByVal p2 As Integer, ByVal p3 As String) Implements IProcessingService.SaveGSTPmt
             If DT Is Nothing Then Return
             Dim sent As Func(Of DataRow, String, Object) = Function(r, c) If(DT.Columns.Contains(c), r(c), Nothing)
             For Each row As DataRow In DT.Rows
@@ -616,7 +616,7 @@ Namespace Services
             ' Plain stand-in: the betas are read from the outside spreadsheet the server reads; nothing is done here.
         End Sub
 
-        Public Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal p5 As String) Implements IProcessingService.UpdateBndLCDNCD
+        Public Sub UpdateBndLCDNCD(ByVal StockCode As String, ByVal LCD As Date, ByVal NCD As Date, ByVal ReversalDate As Date, ByVal ChangeStart As Date, ByVal AllowChanges As String) Implements IProcessingService.UpdateBndLCDNCD
             Upsert("aaBndSecurityPdf", 1, "qStockCode", StockCode, "LCD", LCD, "NCD", NCD)
         End Sub
 
