@@ -16,7 +16,7 @@ Namespace RS_RadarBond
         <OperationContract()>
         Sub BndDTwithLimitOfTrades(ByRef BndTrading As dsProBndFo.FoBndPositionTrnDataTable, ByVal SelStkCode As String, ByVal Mode As String, ByVal Tenor As Integer, ByVal ImpairDate As Date, ByVal Act As String, ByVal arg6 As Boolean, ByVal CrossTrade As Boolean)
         <OperationContract()>
-        Sub BondEVT(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal ImpairDate As Date, ByVal arg5 As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal arg10 As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal arg19 As Double, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal arg25 As String, ByVal Comment As String, ByVal arg27 As String, ByVal arg28 As String, ByVal arg29 As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal arg35 As String)
+        Sub BondEVT(ByVal qMasterID As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal qTrnCode As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal PurchaseYTM As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal ParcelID As String, ByVal v_dblNewRealisedCost As Double, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal CounterParty As String, ByVal Comment As String, ByVal LCD As String, ByVal NCD As String, ByVal ExchgRate As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal qInvType As String)
         <OperationContract()>
         Sub BondFoAAATranUpadate(ByVal dt As DataTable, ByVal i As Integer)
         <OperationContract()>
@@ -38,9 +38,9 @@ Namespace RS_RadarBond
         <OperationContract()>
         Function GetFoBndTranByBreachID(ByVal BreachID As String) As dsProBndFo.FoBndPositionTrnDataTable
         <OperationContract()>
-        Function GetFoBndTranbyUploadedFlag(ByVal arg0 As String, ByVal mTranType As String, ByVal arg2 As String, ByVal arg3 As String) As dsProBndFo.FoBndPositionTrnDataTable
+        Function GetFoBndTranbyUploadedFlag(ByVal UploadedFlag As String, ByVal mTranType As String, ByVal StockCode As String, ByVal FundCode As String) As dsProBndFo.FoBndPositionTrnDataTable
         <OperationContract()>
-        Function GetFoBndTranbyUploadedFlagwithHolding(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable
+        Function GetFoBndTranbyUploadedFlagwithHolding(ByVal UploadedFlag As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal FundCode As String) As DataTable
         <OperationContract()>
         Function GetFoBndTranDuplicate(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal AllocateUnit As Integer, ByVal CalcPrice As Decimal, ByVal CalcMargin As Decimal, ByVal CounterParty As String) As dsProBndFo.FoBndPositionTrnDataTable
         <OperationContract()>
@@ -48,7 +48,7 @@ Namespace RS_RadarBond
         <OperationContract()>
         Function GetFoBondStockView(ByVal StockCode As String) As dsProBndFo.FoBndStockViewDataTable
         <OperationContract()>
-        Function GetHoldingbyHistDateStockFund(ByVal BizDate As Date, ByVal StockCode As String, ByVal arg2 As String) As DsProGenBo.BoAAAPositionMstHstDataTable
+        Function GetHoldingbyHistDateStockFund(ByVal BizDate As Date, ByVal StockCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable
         <OperationContract()>
         Function GetHoldingForBndImpairment(ByVal ImpairDate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable
         <OperationContract()>
@@ -72,11 +72,11 @@ Namespace RS_RadarBond
         <OperationContract()>
         Function LoadBondHoldingbyStock(ByVal StockCode As String, ByVal AccDate As Date, ByVal TValue As Integer, ByVal Action As String, ByVal Backdated As Integer) As DataTable
         <OperationContract()>
-        Function LoadBondHoldingbyStocknFund(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal BKValue As Integer, ByVal arg4 As String) As DataTable
+        Function LoadBondHoldingbyStocknFund(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal BKValue As Integer, ByVal Action As String) As DataTable
         <OperationContract()>
-        Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal arg1 As String)
+        Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal OmgeoFlag As String)
         <OperationContract()>
-        Sub UpdateFoBndTranUploadedFlag(ByVal SelectCriteria As String, ByVal arg1 As String)
+        Sub UpdateFoBndTranUploadedFlag(ByVal SelectCriteria As String, ByVal UploadedFlag As String)
         <OperationContract()>
         Sub UpdateFoBndTrnbyDT(ByVal BuySell As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcPrice2 As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal FundStaffID As String)
         <OperationContract()>

@@ -39,8 +39,8 @@ Namespace RS_RadarBond
             Channel.BndDTwithLimitOfTrades(BndTrading, SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
         End Sub
 
-        Public Sub BondEVT(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal ImpairDate As Date, ByVal arg5 As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal arg10 As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal arg19 As Double, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal arg25 As String, ByVal Comment As String, ByVal arg27 As String, ByVal arg28 As String, ByVal arg29 As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal arg35 As String) Implements IRadarBondService.BondEVT
-            Channel.BondEVT(arg0, arg1, arg2, arg3, ImpairDate, arg5, arg6, v_dblNewUnit, v_dblNewUnit2, v_dblNewPrice, arg10, v_dblNewProceed, v_dblNewProceed2, v_dblNewRealisedGain, ImpairDate2, ImpairDate3, ImpairDate4, arg17, arg18, arg19, arg20, arg21, GetBoBizDate, U_ID, arg24, arg25, Comment, arg27, arg28, arg29, arg30, arg31, arg32, arg33, arg34, arg35)
+        Public Sub BondEVT(ByVal qMasterID As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal qTrnCode As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal PurchaseYTM As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal ParcelID As String, ByVal v_dblNewRealisedCost As Double, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal CounterParty As String, ByVal Comment As String, ByVal LCD As String, ByVal NCD As String, ByVal ExchgRate As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal qInvType As String) Implements IRadarBondService.BondEVT
+            Channel.BondEVT(qMasterID, arg1, qFundCode, qStockCode, ImpairDate, qTrnCode, arg6, v_dblNewUnit, v_dblNewUnit2, v_dblNewPrice, PurchaseYTM, v_dblNewProceed, v_dblNewProceed2, v_dblNewRealisedGain, ImpairDate2, ImpairDate3, ImpairDate4, arg17, ParcelID, v_dblNewRealisedCost, arg20, arg21, GetBoBizDate, U_ID, arg24, CounterParty, Comment, LCD, NCD, ExchgRate, arg30, arg31, arg32, arg33, arg34, qInvType)
         End Sub
 
         Public Sub BondFoAAATranUpadate(ByVal dt As DataTable, ByVal i As Integer) Implements IRadarBondService.BondFoAAATranUpadate
@@ -83,12 +83,12 @@ Namespace RS_RadarBond
             Return Channel.GetFoBndTranByBreachID(BreachID)
         End Function
 
-        Public Function GetFoBndTranbyUploadedFlag(ByVal arg0 As String, ByVal mTranType As String, ByVal arg2 As String, ByVal arg3 As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlag
-            Return Channel.GetFoBndTranbyUploadedFlag(arg0, mTranType, arg2, arg3)
+        Public Function GetFoBndTranbyUploadedFlag(ByVal UploadedFlag As String, ByVal mTranType As String, ByVal StockCode As String, ByVal FundCode As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlag
+            Return Channel.GetFoBndTranbyUploadedFlag(UploadedFlag, mTranType, StockCode, FundCode)
         End Function
 
-        Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlagwithHolding
-            Return Channel.GetFoBndTranbyUploadedFlagwithHolding(arg0, arg1, arg2, arg3)
+        Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal UploadedFlag As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal FundCode As String) As DataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlagwithHolding
+            Return Channel.GetFoBndTranbyUploadedFlagwithHolding(UploadedFlag, TrnCode, StockCode, FundCode)
         End Function
 
         Public Function GetFoBndTranDuplicate(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal AllocateUnit As Integer, ByVal CalcPrice As Decimal, ByVal CalcMargin As Decimal, ByVal CounterParty As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranDuplicate
@@ -103,8 +103,8 @@ Namespace RS_RadarBond
             Return Channel.GetFoBondStockView(StockCode)
         End Function
 
-        Public Function GetHoldingbyHistDateStockFund(ByVal BizDate As Date, ByVal StockCode As String, ByVal arg2 As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetHoldingbyHistDateStockFund
-            Return Channel.GetHoldingbyHistDateStockFund(BizDate, StockCode, arg2)
+        Public Function GetHoldingbyHistDateStockFund(ByVal BizDate As Date, ByVal StockCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetHoldingbyHistDateStockFund
+            Return Channel.GetHoldingbyHistDateStockFund(BizDate, StockCode, FundCode)
         End Function
 
         Public Function GetHoldingForBndImpairment(ByVal ImpairDate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetHoldingForBndImpairment
@@ -151,16 +151,16 @@ Namespace RS_RadarBond
             Return Channel.LoadBondHoldingbyStock(StockCode, AccDate, TValue, Action, Backdated)
         End Function
 
-        Public Function LoadBondHoldingbyStocknFund(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal BKValue As Integer, ByVal arg4 As String) As DataTable Implements IRadarBondService.LoadBondHoldingbyStocknFund
-            Return Channel.LoadBondHoldingbyStocknFund(BndStock, qFundCode, DealDate, BKValue, arg4)
+        Public Function LoadBondHoldingbyStocknFund(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal BKValue As Integer, ByVal Action As String) As DataTable Implements IRadarBondService.LoadBondHoldingbyStocknFund
+            Return Channel.LoadBondHoldingbyStocknFund(BndStock, qFundCode, DealDate, BKValue, Action)
         End Function
 
-        Public Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal arg1 As String) Implements IRadarBondService.UpdateBondTranOmgeoFlag
-            Channel.UpdateBondTranOmgeoFlag(V_TrnID, arg1)
+        Public Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal OmgeoFlag As String) Implements IRadarBondService.UpdateBondTranOmgeoFlag
+            Channel.UpdateBondTranOmgeoFlag(V_TrnID, OmgeoFlag)
         End Sub
 
-        Public Sub UpdateFoBndTranUploadedFlag(ByVal SelectCriteria As String, ByVal arg1 As String) Implements IRadarBondService.UpdateFoBndTranUploadedFlag
-            Channel.UpdateFoBndTranUploadedFlag(SelectCriteria, arg1)
+        Public Sub UpdateFoBndTranUploadedFlag(ByVal SelectCriteria As String, ByVal UploadedFlag As String) Implements IRadarBondService.UpdateFoBndTranUploadedFlag
+            Channel.UpdateFoBndTranUploadedFlag(SelectCriteria, UploadedFlag)
         End Sub
 
         Public Sub UpdateFoBndTrnbyDT(ByVal BuySell As DataTable, ByVal BndStock As String, ByVal SettCurr As String, ByVal Frequency As String, ByVal DealDate As Date, ByVal ValueDate As Date, ByVal CounterParty As String, ByVal CalcBuyYield As Decimal, ByVal CalcPrice As Decimal, ByVal PriceMax As Double, ByVal LCD As Date, ByVal NCD As Date, ByVal TranMethod As String, ByVal CalcPrice2 As Decimal, ByVal CrossTrade As Integer, ByVal MmEditRemark As String, ByVal DealerName As String, ByVal FundStaffID As String) Implements IRadarBondService.UpdateFoBndTrnbyDT

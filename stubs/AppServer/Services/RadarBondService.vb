@@ -130,14 +130,14 @@ Namespace Services
             BndDTwithLimit(CType(BndTrading, DataTable), SelStkCode, Mode, Tenor, ImpairDate, Act, arg6, CrossTrade)
         End Sub
 
-        Public Sub BondEVT(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String, ByVal ImpairDate As Date, ByVal arg5 As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal arg10 As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal arg18 As String, ByVal arg19 As Double, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal arg25 As String, ByVal Comment As String, ByVal arg27 As String, ByVal arg28 As String, ByVal arg29 As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal arg35 As String) Implements IRadarBondService.BondEVT
-            ' The bond event (the impairment, BX) is booked on the holding (arg0) as entered: the units and
-            ' price, the proceeds and the gain realised, on the event's dates, with its parcel (arg18),
-            ' coupon dates (arg27, arg28), exchange rate (arg29) and investment type (arg35).
-            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo(arg5), "MasterBuyID", arg0, "qMasterID", arg0, "qFundCode", arg2, "qStockCode", arg3, "qProductType", "BND", "qTrnCode", arg5,
-                   "TradeDate", ImpairDate, "AccDate", ImpairDate2, "ValueDate", ImpairDate3, "PayDate", ImpairDate4, "UnitFaceValue", v_dblNewUnit, "TranPrice", v_dblNewPrice, "TranYTM", arg10,
-                   "SCNetProceed", v_dblNewProceed, "TranProceed", v_dblNewProceed2, "TranGains", v_dblNewRealisedGain, "ParcelID", arg18, "LCD", arg27, "NCD", arg28, "ExchgRateSF", arg29,
-                   "qInvType", arg35, "Remarks", Comment, "KeyInBy", U_ID, "KeyInDate", GetBoBizDate)
+        Public Sub BondEVT(ByVal qMasterID As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal qTrnCode As String, ByVal arg6 As String, ByVal v_dblNewUnit As Double, ByVal v_dblNewUnit2 As Double, ByVal v_dblNewPrice As Double, ByVal PurchaseYTM As String, ByVal v_dblNewProceed As Double, ByVal v_dblNewProceed2 As Double, ByVal v_dblNewRealisedGain As Double, ByVal ImpairDate2 As Date, ByVal ImpairDate3 As Date, ByVal ImpairDate4 As Date, ByVal arg17 As String, ByVal ParcelID As String, ByVal v_dblNewRealisedCost As Double, ByVal arg20 As String, ByVal arg21 As Integer, ByVal GetBoBizDate As Date, ByVal U_ID As String, ByVal arg24 As Integer, ByVal CounterParty As String, ByVal Comment As String, ByVal LCD As String, ByVal NCD As String, ByVal ExchgRate As String, ByVal arg30 As Integer, ByVal arg31 As Integer, ByVal arg32 As Integer, ByVal arg33 As Integer, ByVal arg34 As Integer, ByVal qInvType As String) Implements IRadarBondService.BondEVT
+            ' The bond event (the impairment, BX) is booked on the holding (qMasterID) as entered: the units and
+            ' price, the proceeds and the gain realised, on the event's dates, with its parcel (ParcelID),
+            ' coupon dates (LCD, NCD), exchange rate (ExchgRate) and investment type (qInvType).
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo(qTrnCode), "MasterBuyID", qMasterID, "qMasterID", qMasterID, "qFundCode", qFundCode, "qStockCode", qStockCode, "qProductType", "BND", "qTrnCode", qTrnCode,
+                   "TradeDate", ImpairDate, "AccDate", ImpairDate2, "ValueDate", ImpairDate3, "PayDate", ImpairDate4, "UnitFaceValue", v_dblNewUnit, "TranPrice", v_dblNewPrice, "TranYTM", PurchaseYTM,
+                   "SCNetProceed", v_dblNewProceed, "TranProceed", v_dblNewProceed2, "TranGains", v_dblNewRealisedGain, "ParcelID", ParcelID, "LCD", LCD, "NCD", NCD, "ExchgRateSF", ExchgRate,
+                   "qInvType", qInvType, "Remarks", Comment, "KeyInBy", U_ID, "KeyInDate", GetBoBizDate)
         End Sub
 
         Public Sub BondFoAAATranUpadate(ByVal dt As DataTable, ByVal i As Integer) Implements IRadarBondService.BondFoAAATranUpadate
@@ -271,9 +271,9 @@ Namespace Services
 
         ''' <summary>The orders whose Uploaded flag is one of the flags ("AA|AB|F"), whose transaction code,
         ''' stock and fund match the LIKE patterns given ("%P", "%MGS%", "%%").</summary>
-        Public Function GetFoBndTranbyUploadedFlag(ByVal arg0 As String, ByVal mTranType As String, ByVal arg2 As String, ByVal arg3 As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlag
-            Dim flags As String() = If(arg0, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
-            Dim result As dsProBndFo.FoBndPositionTrnDataTable = Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qTrnCode", mTranType, "qStockCode", arg2, "qFundCode", arg3)
+        Public Function GetFoBndTranbyUploadedFlag(ByVal UploadedFlag As String, ByVal mTranType As String, ByVal StockCode As String, ByVal FundCode As String) As dsProBndFo.FoBndPositionTrnDataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlag
+            Dim flags As String() = If(UploadedFlag, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
+            Dim result As dsProBndFo.FoBndPositionTrnDataTable = Filtered(New dsProBndFo.FoBndPositionTrnDataTable, "qTrnCode", mTranType, "qStockCode", StockCode, "qFundCode", FundCode)
             For Each row As DataRow In result.Select()
                 If Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) Then result.Rows.Remove(row)
             Next
@@ -281,10 +281,10 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlagwithHolding
+        Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal UploadedFlag As String, ByVal TrnCode As String, ByVal StockCode As String, ByVal FundCode As String) As DataTable Implements IRadarBondService.GetFoBndTranbyUploadedFlagwithHolding
             ' The orders (rows with an order number) whose Uploaded flag is one of the flags ("OA|OK"),
             ' matching the code, stock and fund patterns.
-            Dim flags As String() = If(arg0, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
+            Dim flags As String() = If(UploadedFlag, "").Split("|"c).Select(Function(f) f.Trim()).ToArray()
             ' The amounts and dates the order screen computes with come typed; its allocation amounts (fees, profit and
             ' settled value) read 0 in an order stored without them, as they start in the allocation table (BndDTwithLimit).
             Dim allocated As String() = {"OtherFees", "WSProfit", "WSSettledValue"}
@@ -295,7 +295,7 @@ Namespace Services
             Next
             ' No AccruedInt: the order screen adds it to the order picked and takes a list without it as none picked.
             If result.Columns.Contains("AccruedInt") Then result.Columns.Remove("AccruedInt")
-            Filtered(result, "qTrnCode", arg1, "qStockCode", arg2, "qFundCode", arg3)
+            Filtered(result, "qTrnCode", TrnCode, "qStockCode", StockCode, "qFundCode", FundCode)
             For Each row As DataRow In result.Select()
                 If Not result.Columns.Contains("Uploaded") OrElse Not flags.Contains(If(Text(row("Uploaded")), "").Trim(), StringComparer.OrdinalIgnoreCase) OrElse Not result.Columns.Contains("qBndOrderID") OrElse If(Text(row("qBndOrderID")), "") = "" Then
                     result.Rows.Remove(row)
@@ -322,7 +322,7 @@ Namespace Services
             Return BondTrades(New dsProBndFo.FoBndStockViewDataTable, Function(r) Matches(r, {"qStockCode", StockCode}) AndAlso Not Same(r("Uploaded"), "C"))
         End Function
 
-        Public Function GetHoldingbyHistDateStockFund(ByVal BizDate As Date, ByVal StockCode As String, ByVal arg2 As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetHoldingbyHistDateStockFund
+        Public Function GetHoldingbyHistDateStockFund(ByVal BizDate As Date, ByVal StockCode As String, ByVal FundCode As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarBondService.GetHoldingbyHistDateStockFund
             Return Filtered(New DsProGenBo.BoAAAPositionMstHstDataTable, "qStockCode", StockCode)
         End Function
 
@@ -409,23 +409,23 @@ Namespace Services
             Return BondHoldings(StockCode, Nothing, AccDate, TValue, Action)
         End Function
 
-        Public Function LoadBondHoldingbyStocknFund(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal BKValue As Integer, ByVal arg4 As String) As DataTable Implements IRadarBondService.LoadBondHoldingbyStocknFund
+        Public Function LoadBondHoldingbyStocknFund(ByVal BndStock As String, ByVal qFundCode As String, ByVal DealDate As Date, ByVal BKValue As Integer, ByVal Action As String) As DataTable Implements IRadarBondService.LoadBondHoldingbyStocknFund
             ' The fund's parcels of the bond held on the date (an instruction's sale is made from them).
-            Return BondHoldings(BndStock, qFundCode, DealDate, BKValue, arg4)
+            Return BondHoldings(BndStock, qFundCode, DealDate, BKValue, Action)
         End Function
 
         ''' <summary>Sets the trade's trade matching (Omgeo) flag.</summary>
-        Public Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal arg1 As String) Implements IRadarBondService.UpdateBondTranOmgeoFlag
-            If Table("FoBndPositionTrn").Select().Any(Function(r) Same(r("qBndTrnID"), V_TrnID)) Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", V_TrnID, "OmgeoFlag", arg1)
+        Public Sub UpdateBondTranOmgeoFlag(ByVal V_TrnID As String, ByVal OmgeoFlag As String) Implements IRadarBondService.UpdateBondTranOmgeoFlag
+            If Table("FoBndPositionTrn").Select().Any(Function(r) Same(r("qBndTrnID"), V_TrnID)) Then Upsert("FoBndPositionTrn", 1, "qBndTrnID", V_TrnID, "OmgeoFlag", OmgeoFlag)
         End Sub
 
         ''' <summary>Sets the Uploaded flag of the stored orders the criteria selects ("qBndTrnID in ('A','B')").</summary>
-        Public Sub UpdateFoBndTranUploadedFlag(ByVal SelectCriteria As String, ByVal arg1 As String) Implements IRadarBondService.UpdateFoBndTranUploadedFlag
+        Public Sub UpdateFoBndTranUploadedFlag(ByVal SelectCriteria As String, ByVal UploadedFlag As String) Implements IRadarBondService.UpdateFoBndTranUploadedFlag
             Dim store As DataTable = Table("FoBndPositionTrn")
             SyncLock store
                 If Not store.Columns.Contains("Uploaded") Then store.Columns.Add("Uploaded", GetType(String))
                 For Each row As DataRow In store.Select(SelectCriteria)
-                    row("Uploaded") = arg1
+                    row("Uploaded") = UploadedFlag
                 Next
                 store.AcceptChanges()
             End SyncLock
