@@ -6,7 +6,7 @@ Namespace RS_RadarCash
     <ServiceContract()>
     Partial Public Interface IRadarCashService
         <OperationContract()>
-        Function CheckCashFlowExists(ByVal arg0 As String, ByVal Currency As String) As Boolean
+        Function CheckCashFlowExists(ByVal FundCode As String, ByVal Currency As String) As Boolean
         <OperationContract()>
         Sub ClearPlacements(ByVal arg0 As Integer)
         <OperationContract()>
@@ -18,17 +18,17 @@ Namespace RS_RadarCash
         <OperationContract()>
         Function EditPlacementOmnibus(ByVal PlacementDT As DsProCshFo.FoCshPositionTrnDataTable) As Boolean
         <OperationContract()>
-        Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String
+        Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal FileFormat As String) As String
         <OperationContract()>
         Sub FENNODEXCashFlowInsertDeleteCCCBRPFP(ByVal ceTodayPlacement As Boolean, ByVal ceCBCC As Boolean, ByVal ceExcludeUnsettle As Boolean)
         <OperationContract()>
-        Function Get_FoCshBankDetailByFund_Currency(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable
+        Function Get_FoCshBankDetailByFund_Currency(ByVal FundCode As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable
         <OperationContract()>
         Function GetAllPlacementExceptCbyFundGrpCode(ByVal FundGrpCode As String) As DsProCshFo.FoCshPositionTrnDataTable
         <OperationContract()>
         Function GetCashByFundGrp(ByVal FundGrpCode As String) As DsProCshFo.FoCshFundViewDataTable
         <OperationContract()>
-        Function GetCashFlowBySettlementLegFlagCurr(ByVal arg0 As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable
+        Function GetCashFlowBySettlementLegFlagCurr(ByVal SettlementLegFlag As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable
         <OperationContract()>
         Function GetCashLimitEngine(ByVal BreachDT As DsProCshFo.BreachDTDataTable, ByVal EditMode As Boolean) As DataTable
         <OperationContract()>
@@ -38,9 +38,9 @@ Namespace RS_RadarCash
         <OperationContract()>
         Function GetCashProjectionSummary(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable
         <OperationContract()>
-        Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable
+        Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal TodaySettFlag As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable
         <OperationContract()>
-        Function GetCashProjectionSummaryTotalSumSameDate(ByVal arg0 As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable
+        Function GetCashProjectionSummaryTotalSumSameDate(ByVal FundCode As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable
         <OperationContract()>
         Function GetCashProjectionSummarywithGLBankBalance(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable
         <OperationContract()>
@@ -74,7 +74,7 @@ Namespace RS_RadarCash
         <OperationContract()>
         Function GetRptCashFlowDetails(ByVal PlaceFlag As String, ByVal FundCode As String, ByVal ProcessingDate As Date, ByVal PrintPageFlag As Integer) As DsProCshFo.sp_RptRCCashFlowDetailsDataTable
         <OperationContract()>
-        Function GetRCashSODCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable
+        Function GetRCashSODCashAvailable(ByVal FundCode As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable
         <OperationContract()>
         Function GetRCBankDetails(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal Currency As String) As DsProCshFo.sp_GenRCBankDetailDataTable
         <OperationContract()>

@@ -12,8 +12,8 @@ Namespace RS_RadarCash
             MyBase.New(binding, remoteAddress)
         End Sub
 
-        Public Function CheckCashFlowExists(ByVal arg0 As String, ByVal Currency As String) As Boolean Implements IRadarCashService.CheckCashFlowExists
-            Return Channel.CheckCashFlowExists(arg0, Currency)
+        Public Function CheckCashFlowExists(ByVal FundCode As String, ByVal Currency As String) As Boolean Implements IRadarCashService.CheckCashFlowExists
+            Return Channel.CheckCashFlowExists(FundCode, Currency)
         End Function
 
         Public Sub ClearPlacements(ByVal arg0 As Integer) Implements IRadarCashService.ClearPlacements
@@ -36,16 +36,16 @@ Namespace RS_RadarCash
             Return Channel.EditPlacementOmnibus(PlacementDT)
         End Function
 
-        Public Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarCashService.EmailPlacementSlip
-            Return Channel.EmailPlacementSlip(FundGrpCode, Subject, SendTo, CC, Line1, Line2, Line3, Line4, Line5, arg9)
+        Public Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal FileFormat As String) As String Implements IRadarCashService.EmailPlacementSlip
+            Return Channel.EmailPlacementSlip(FundGrpCode, Subject, SendTo, CC, Line1, Line2, Line3, Line4, Line5, FileFormat)
         End Function
 
         Public Sub FENNODEXCashFlowInsertDeleteCCCBRPFP(ByVal ceTodayPlacement As Boolean, ByVal ceCBCC As Boolean, ByVal ceExcludeUnsettle As Boolean) Implements IRadarCashService.FENNODEXCashFlowInsertDeleteCCCBRPFP
             Channel.FENNODEXCashFlowInsertDeleteCCCBRPFP(ceTodayPlacement, ceCBCC, ceExcludeUnsettle)
         End Sub
 
-        Public Function Get_FoCshBankDetailByFund_Currency(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements IRadarCashService.Get_FoCshBankDetailByFund_Currency
-            Return Channel.Get_FoCshBankDetailByFund_Currency(arg0, Currency)
+        Public Function Get_FoCshBankDetailByFund_Currency(ByVal FundCode As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements IRadarCashService.Get_FoCshBankDetailByFund_Currency
+            Return Channel.Get_FoCshBankDetailByFund_Currency(FundCode, Currency)
         End Function
 
         Public Function GetAllPlacementExceptCbyFundGrpCode(ByVal FundGrpCode As String) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetAllPlacementExceptCbyFundGrpCode
@@ -56,8 +56,8 @@ Namespace RS_RadarCash
             Return Channel.GetCashByFundGrp(FundGrpCode)
         End Function
 
-        Public Function GetCashFlowBySettlementLegFlagCurr(ByVal arg0 As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCashFlowBySettlementLegFlagCurr
-            Return Channel.GetCashFlowBySettlementLegFlagCurr(arg0, Currency)
+        Public Function GetCashFlowBySettlementLegFlagCurr(ByVal SettlementLegFlag As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCashFlowBySettlementLegFlagCurr
+            Return Channel.GetCashFlowBySettlementLegFlagCurr(SettlementLegFlag, Currency)
         End Function
 
         Public Function GetCashLimitEngine(ByVal BreachDT As DsProCshFo.BreachDTDataTable, ByVal EditMode As Boolean) As DataTable Implements IRadarCashService.GetCashLimitEngine
@@ -76,12 +76,12 @@ Namespace RS_RadarCash
             Return Channel.GetCashProjectionSummary(FundCode, PosDate, PosEndDate, CmdForeignIndex)
         End Function
 
-        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
-            Return Channel.GetCashProjectionSummaryByTodaySettFlag(v, bizDate, bizDate2, arg3, v2)
+        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal TodaySettFlag As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
+            Return Channel.GetCashProjectionSummaryByTodaySettFlag(v, bizDate, bizDate2, TodaySettFlag, v2)
         End Function
 
-        Public Function GetCashProjectionSummaryTotalSumSameDate(ByVal arg0 As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummaryTotalSumSameDate
-            Return Channel.GetCashProjectionSummaryTotalSumSameDate(arg0, D1, D3, FXindicator)
+        Public Function GetCashProjectionSummaryTotalSumSameDate(ByVal FundCode As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummaryTotalSumSameDate
+            Return Channel.GetCashProjectionSummaryTotalSumSameDate(FundCode, D1, D3, FXindicator)
         End Function
 
         Public Function GetCashProjectionSummarywithGLBankBalance(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummarywithGLBankBalance
@@ -148,8 +148,8 @@ Namespace RS_RadarCash
             Return Channel.GetRptCashFlowDetails(PlaceFlag, FundCode, ProcessingDate, PrintPageFlag)
         End Function
 
-        Public Function GetRCashSODCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable Implements IRadarCashService.GetRCashSODCashAvailable
-            Return Channel.GetRCashSODCashAvailable(arg0, arg1, BizDate, GlobalCurrency)
+        Public Function GetRCashSODCashAvailable(ByVal FundCode As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable Implements IRadarCashService.GetRCashSODCashAvailable
+            Return Channel.GetRCashSODCashAvailable(FundCode, arg1, BizDate, GlobalCurrency)
         End Function
 
         Public Function GetRCBankDetails(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal Currency As String) As DsProCshFo.sp_GenRCBankDetailDataTable Implements IRadarCashService.GetRCBankDetails

@@ -6,9 +6,9 @@ Namespace Services
     Partial Public Class RadarCashService
         Implements IRadarCashService
 
-        Public Function CheckCashFlowExists(ByVal arg0 As String, ByVal Currency As String) As Boolean Implements IRadarCashService.CheckCashFlowExists
+        Public Function CheckCashFlowExists(ByVal FundCode As String, ByVal Currency As String) As Boolean Implements IRadarCashService.CheckCashFlowExists
             ' Whether cash flow details were saved for the fund(s) and currency.
-            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", Currency).Rows.Count > 0
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(FundCode), "qCurrencyCode", Currency).Rows.Count > 0
         End Function
 
         Public Sub ClearPlacements(ByVal arg0 As Integer) Implements IRadarCashService.ClearPlacements
@@ -46,7 +46,7 @@ Namespace Services
         ''' listed for the group but the breached ones (Uploaded B), sent as Files.MailSlip sends a slip.
         ''' Answers DONE, else the reason it was not sent.
         ''' </summary>
-        Public Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarCashService.EmailPlacementSlip
+        Public Function EmailPlacementSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal FileFormat As String) As String Implements IRadarCashService.EmailPlacementSlip
             Try
                 Dim slip As New DataTable("PlacementSlip")
                 For Each name As String In {"Fund", "Counterparty", "Stock", "Trade Date", "Maturity Date", "Tenor", "Face Value", "Rate"}
@@ -58,7 +58,7 @@ Namespace Services
                     slip.Rows.Add(p("qFundCode"), p("qCPCode"), p("qStockCode"), shown(p("TradeDate"), "dd-MMM-yyyy"), shown(p("MaturityDate"), "dd-MMM-yyyy"), shown(p("Tenor"), "0"), shown(p("FaceValue"), "#,##0.00"), shown(p("Rate"), "0.####"))
                 Next
                 If slip.Rows.Count = 0 Then Return "No placement of fund group " & FundGrpCode & " to send."
-                Files.MailSlip(slip, "Placement Slip", "PlacementSlip_" & FundGrpCode, Subject, SendTo, CC, {Line1, Line2, Line3, Line4, Line5}, arg9)
+                Files.MailSlip(slip, "Placement Slip", "PlacementSlip_" & FundGrpCode, Subject, SendTo, CC, {Line1, Line2, Line3, Line4, Line5}, FileFormat)
                 Return "DONE"
             Catch ex As Exception
                 Return ex.Message
@@ -71,9 +71,9 @@ Namespace Services
             ' the bank details then read the stored flows as they are.
         End Sub
 
-        Public Function Get_FoCshBankDetailByFund_Currency(ByVal arg0 As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements IRadarCashService.Get_FoCshBankDetailByFund_Currency
+        Public Function Get_FoCshBankDetailByFund_Currency(ByVal FundCode As String, ByVal Currency As String) As DsProCshFo._FoCshBankDetailDataTable Implements IRadarCashService.Get_FoCshBankDetailByFund_Currency
             ' The cash flow details saved for the fund(s) ("%%" every fund) and currency.
-            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", Currency)
+            Return Filtered(New DsProCshFo._FoCshBankDetailDataTable, "qFundCode", AllOr(FundCode), "qCurrencyCode", Currency)
         End Function
 
         Public Function GetAllPlacementExceptCbyFundGrpCode(ByVal FundGrpCode As String) As DsProCshFo.FoCshPositionTrnDataTable Implements IRadarCashService.GetAllPlacementExceptCbyFundGrpCode
@@ -94,9 +94,9 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetCashFlowBySettlementLegFlagCurr(ByVal arg0 As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCashFlowBySettlementLegFlagCurr
+        Public Function GetCashFlowBySettlementLegFlagCurr(ByVal SettlementLegFlag As Integer, ByVal Currency As String) As DsProCshBo.aaAAACashFlowTrnDataTable Implements IRadarCashService.GetCashFlowBySettlementLegFlagCurr
             ' The cash flows of the settlement leg flag asked (the bank details ask -2, the unsettled ones) in the currency.
-            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "SettlementLegFlag", arg0, "StockCurrency", Currency)
+            Return Filtered(New DsProCshBo.aaAAACashFlowTrnDataTable, "SettlementLegFlag", SettlementLegFlag, "StockCurrency", Currency)
         End Function
 
         Public Function GetCashLimitEngine(ByVal BreachDT As DsProCshFo.BreachDTDataTable, ByVal EditMode As Boolean) As DataTable Implements IRadarCashService.GetCashLimitEngine
@@ -134,7 +134,7 @@ Namespace Services
             Return ProjectedFlows(FundCode, PosDate, PosEndDate, CmdForeignIndex)
         End Function
 
-        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal arg3 As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
+        Public Function GetCashProjectionSummaryByTodaySettFlag(ByVal v As String, ByVal bizDate As Date, ByVal bizDate2 As Date, ByVal TodaySettFlag As Integer, ByVal v2 As String) As DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable Implements IRadarCashService.GetCashProjectionSummaryByTodaySettFlag
             ' The fund's projected flows in the currency asked settling between the dates, each with its category and
             ' sum (typed, as the drill-down takes it). The cash deals hold no settlement flag: the flag sent (0) is not applied.
             Dim result As New DsProCshFo.sp_GenCashProjectionSummaryTodaySettFlagDataTable
@@ -145,8 +145,8 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetCashProjectionSummaryTotalSumSameDate(ByVal arg0 As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummaryTotalSumSameDate
-            Return ProjectedFlows(arg0, D1, D3, FXindicator)
+        Public Function GetCashProjectionSummaryTotalSumSameDate(ByVal FundCode As String, ByVal D1 As Date, ByVal D3 As Date, ByVal FXindicator As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummaryTotalSumSameDate
+            Return ProjectedFlows(FundCode, D1, D3, FXindicator)
         End Function
 
         Public Function GetCashProjectionSummarywithGLBankBalance(ByVal FundCode As String, ByVal PosDate As Date, ByVal PosEndDate As Date, ByVal CmdForeignIndex As Integer) As DataTable Implements IRadarCashService.GetCashProjectionSummarywithGLBankBalance
@@ -334,11 +334,11 @@ Namespace Services
             Return Rows(New DsProCshFo.sp_RptRCCashFlowDetailsDataTable, "qFundCode", If(FundCode = "" OrElse FundCode = "%%", Nothing, FundCode))
         End Function
 
-        Public Function GetRCashSODCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable Implements IRadarCashService.GetRCashSODCashAvailable
+        Public Function GetRCashSODCashAvailable(ByVal FundCode As String, ByVal arg1 As Integer, ByVal BizDate As Date, ByVal GlobalCurrency As String) As DsProCshFo.sp_GenRCSODCashAvailableDataTable Implements IRadarCashService.GetRCashSODCashAvailable
             ' The start-of-day cash available of the fund(s) ("%%" every fund) in the currency asked. A plain
             ' stand-in as to the date and the flag (1 or 0, as the screens ask): the stored rows are the
             ' business day's own, which the server works out from its bank and settlement records.
-            Return Filtered(New DsProCshFo.sp_GenRCSODCashAvailableDataTable, "qFundCode", AllOr(arg0), "qCurrencyCode", AllOr(GlobalCurrency))
+            Return Filtered(New DsProCshFo.sp_GenRCSODCashAvailableDataTable, "qFundCode", AllOr(FundCode), "qCurrencyCode", AllOr(GlobalCurrency))
         End Function
 
         Public Function GetRCBankDetails(ByVal GetBoBizDate As Date, ByVal GetBoBizDate2 As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As Integer, ByVal Currency As String) As DsProCshFo.sp_GenRCBankDetailDataTable Implements IRadarCashService.GetRCBankDetails
