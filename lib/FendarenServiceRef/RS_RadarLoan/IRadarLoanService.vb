@@ -12,15 +12,15 @@ Namespace RS_RadarLoan
         <OperationContract()>
         Function GetCollateralMst(ByVal LoanAccCode As String) As DSProLonBo.BoLonCollateralMstDataTable
         <OperationContract()>
-        Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal arg1 As String) As DataTable
+        Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal FundCode As String) As DataTable
         <OperationContract()>
-        Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal arg1 As String, ByVal MaturityDate As Date) As DataTable
+        Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal FundCode As String, ByVal MaturityDate As Date) As DataTable
         <OperationContract()>
-        Function GetFreqDesc(ByVal arg0 As String) As String
+        Function GetFreqDesc(ByVal PymtFreq As String) As String
         <OperationContract()>
         Function GetFreqSelectedIndex(ByVal CalcFreq As String) As Integer
         <OperationContract()>
-        Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal arg3 As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable
+        Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal Status As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable
         <OperationContract()>
         Function GetLoanAppDetails(ByVal LoanAccCode As String) As DSProLonBo.BoLonApplicationSdfDataTable
         <OperationContract()>
@@ -30,9 +30,9 @@ Namespace RS_RadarLoan
         <OperationContract()>
         Function GetLoanProjSchedule(ByVal LoanAccCode As String, ByVal BizDate As Date) As DataTable
         <OperationContract()>
-        Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable
+        Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal FundCode As String, ByVal TranCode As String) As DataTable
         <OperationContract()>
-        Function GetPymtStructure(ByVal arg0 As String) As String
+        Function GetPymtStructure(ByVal PymtStructure As String) As String
         <OperationContract()>
         Function GetSecAgentCode(ByVal SecAgentCode As String) As DSProLonBo.BoLonSecAgentSdfDataTable
         <OperationContract()>

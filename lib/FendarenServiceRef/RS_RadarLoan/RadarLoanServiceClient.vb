@@ -24,24 +24,24 @@ Namespace RS_RadarLoan
             Return Channel.GetCollateralMst(LoanAccCode)
         End Function
 
-        Public Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal arg1 As String) As DataTable Implements IRadarLoanService.GetCurLoanHolding
-            Return Channel.GetCurLoanHolding(LoanAccCode, arg1)
+        Public Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal FundCode As String) As DataTable Implements IRadarLoanService.GetCurLoanHolding
+            Return Channel.GetCurLoanHolding(LoanAccCode, FundCode)
         End Function
 
-        Public Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal arg1 As String, ByVal MaturityDate As Date) As DataTable Implements IRadarLoanService.GetCurLoanHoldingForLoanMaturity
-            Return Channel.GetCurLoanHoldingForLoanMaturity(LoanAccCode, arg1, MaturityDate)
+        Public Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal FundCode As String, ByVal MaturityDate As Date) As DataTable Implements IRadarLoanService.GetCurLoanHoldingForLoanMaturity
+            Return Channel.GetCurLoanHoldingForLoanMaturity(LoanAccCode, FundCode, MaturityDate)
         End Function
 
-        Public Function GetFreqDesc(ByVal arg0 As String) As String Implements IRadarLoanService.GetFreqDesc
-            Return Channel.GetFreqDesc(arg0)
+        Public Function GetFreqDesc(ByVal PymtFreq As String) As String Implements IRadarLoanService.GetFreqDesc
+            Return Channel.GetFreqDesc(PymtFreq)
         End Function
 
         Public Function GetFreqSelectedIndex(ByVal CalcFreq As String) As Integer Implements IRadarLoanService.GetFreqSelectedIndex
             Return Channel.GetFreqSelectedIndex(CalcFreq)
         End Function
 
-        Public Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal arg3 As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable Implements IRadarLoanService.GetLoanAppByLoanAccCodeNAppDate
-            Return Channel.GetLoanAppByLoanAccCodeNAppDate(LoanAccCode, AppStartDate, AppEndDate, arg3)
+        Public Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal Status As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable Implements IRadarLoanService.GetLoanAppByLoanAccCodeNAppDate
+            Return Channel.GetLoanAppByLoanAccCodeNAppDate(LoanAccCode, AppStartDate, AppEndDate, Status)
         End Function
 
         Public Function GetLoanAppDetails(ByVal LoanAccCode As String) As DSProLonBo.BoLonApplicationSdfDataTable Implements IRadarLoanService.GetLoanAppDetails
@@ -60,12 +60,12 @@ Namespace RS_RadarLoan
             Return Channel.GetLoanProjSchedule(LoanAccCode, BizDate)
         End Function
 
-        Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
-            Return Channel.GetLoanTrn(LoanAccCode, TradeDate, arg2, TranCode)
+        Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal FundCode As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
+            Return Channel.GetLoanTrn(LoanAccCode, TradeDate, FundCode, TranCode)
         End Function
 
-        Public Function GetPymtStructure(ByVal arg0 As String) As String Implements IRadarLoanService.GetPymtStructure
-            Return Channel.GetPymtStructure(arg0)
+        Public Function GetPymtStructure(ByVal PymtStructure As String) As String Implements IRadarLoanService.GetPymtStructure
+            Return Channel.GetPymtStructure(PymtStructure)
         End Function
 
         Public Function GetSecAgentCode(ByVal SecAgentCode As String) As DSProLonBo.BoLonSecAgentSdfDataTable Implements IRadarLoanService.GetSecAgentCode

@@ -72,12 +72,12 @@ Namespace Services
             Return Filtered(New DSProLonBo.BoLonCollateralMstDataTable, "qLoanAccCode", LoanAccCode)
         End Function
 
-        Public Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal arg1 As String) As DataTable Implements IRadarLoanService.GetCurLoanHolding
-            Return LoanHoldings(LoanAccCode, arg1, Nothing)
+        Public Function GetCurLoanHolding(ByVal LoanAccCode As String, ByVal FundCode As String) As DataTable Implements IRadarLoanService.GetCurLoanHolding
+            Return LoanHoldings(LoanAccCode, FundCode, Nothing)
         End Function
 
-        Public Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal arg1 As String, ByVal MaturityDate As Date) As DataTable Implements IRadarLoanService.GetCurLoanHoldingForLoanMaturity
-            Return LoanHoldings(LoanAccCode, arg1, MaturityDate)
+        Public Function GetCurLoanHoldingForLoanMaturity(ByVal LoanAccCode As String, ByVal FundCode As String, ByVal MaturityDate As Date) As DataTable Implements IRadarLoanService.GetCurLoanHoldingForLoanMaturity
+            Return LoanHoldings(LoanAccCode, FundCode, MaturityDate)
         End Function
 
         ''' <summary>The loan (LON) positions of the account and fund asked ("%%" any) with principal outstanding,
@@ -94,8 +94,8 @@ Namespace Services
 
         ''' <summary>The text of a frequency code (D, W, M, Q, SA, A, N) as Loan Approval's frequency lists show
         ''' it, "" for none.</summary>
-        Public Function GetFreqDesc(ByVal arg0 As String) As String Implements IRadarLoanService.GetFreqDesc
-            Dim index As Integer = GetFreqSelectedIndex(arg0)
+        Public Function GetFreqDesc(ByVal PymtFreq As String) As String Implements IRadarLoanService.GetFreqDesc
+            Dim index As Integer = GetFreqSelectedIndex(PymtFreq)
             Return If(index < 0, "", {"Daily", "Weekly", "Monthly", "Quarterly", "Semi Annually", "Annually", "None"}(index))
         End Function
 
@@ -104,13 +104,13 @@ Namespace Services
             Return Array.IndexOf({"D", "W", "M", "Q", "SA", "A", "N"}, CalcFreq)
         End Function
 
-        Public Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal arg3 As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable Implements IRadarLoanService.GetLoanAppByLoanAccCodeNAppDate
+        Public Function GetLoanAppByLoanAccCodeNAppDate(ByVal LoanAccCode As String, ByVal AppStartDate As Date, ByVal AppEndDate As Date, ByVal Status As String) As DSProLonBo.pvGetLoanAppDataForApprovalDataTable Implements IRadarLoanService.GetLoanAppByLoanAccCodeNAppDate
             ' The applications of the statuses given ("P|R") applied for within the dates, with the amount
             ' proposed as the loan amount and the borrower's name.
             Dim result = FilteredFrom("BoLonApplicationSdf", New DSProLonBo.pvGetLoanAppDataForApprovalDataTable, "qLoanAccCode", LoanAccCode)
             For Each row As DataRow In result.Rows.Cast(Of DataRow)().ToList()
                 Dim appDate As String = Find("AppDate", "BoLonApplicationSdf", "qLoanAccCode", row("qLoanAccCode"))
-                If Not arg3.Split("|"c).Contains(Convert.ToString(row("Status"))) OrElse String.IsNullOrEmpty(appDate) OrElse CDate(ToType(appDate, GetType(Date))).Date < AppStartDate.Date OrElse CDate(ToType(appDate, GetType(Date))).Date > AppEndDate.Date Then
+                If Not Status.Split("|"c).Contains(Convert.ToString(row("Status"))) OrElse String.IsNullOrEmpty(appDate) OrElse CDate(ToType(appDate, GetType(Date))).Date < AppStartDate.Date OrElse CDate(ToType(appDate, GetType(Date))).Date > AppEndDate.Date Then
                     result.Rows.Remove(row)
                     Continue For
                 End If
@@ -190,10 +190,10 @@ Namespace Services
             Return schedule
         End Function
 
-        Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal arg2 As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
+        Public Function GetLoanTrn(ByVal LoanAccCode As String, ByVal TradeDate As Date, ByVal FundCode As String, ByVal TranCode As String) As DataTable Implements IRadarLoanService.GetLoanTrn
             ' The loan events of the account (LoanEVT keeps it in ContractNote) and fund asked ("%%" any) of
             ' that transaction code traded on that date, but those reversed.
-            Dim events As DataTable = FilteredBetween(Table("BoAAAPositionTrn").Clone(), "TradeDate", TradeDate, TradeDate, "ContractNote", LoanAccCode, "qFundCode", arg2, "qTrnCode", TranCode)
+            Dim events As DataTable = FilteredBetween(Table("BoAAAPositionTrn").Clone(), "TradeDate", TradeDate, TradeDate, "ContractNote", LoanAccCode, "qFundCode", FundCode, "qTrnCode", TranCode)
             For Each row As DataRow In events.Select().Where(AddressOf Reversed)
                 events.Rows.Remove(row)
             Next
@@ -202,10 +202,10 @@ Namespace Services
 
         ''' <summary>The text of a payment structure code (the place in Loan Approval's payment structure list:
         ''' 0 None, 1 Fixed Principal, 2 Principal &amp; Interest, 3 Scheduled Principal), "" for none.</summary>
-        Public Function GetPymtStructure(ByVal arg0 As String) As String Implements IRadarLoanService.GetPymtStructure
+        Public Function GetPymtStructure(ByVal PymtStructure As String) As String Implements IRadarLoanService.GetPymtStructure
             Dim structures As String() = {"None", "Fixed Principal", "Principal & Interest", "Scheduled Principal"}
             Dim index As Integer
-            Return If(Integer.TryParse(arg0, index) AndAlso index >= 0 AndAlso index < structures.Length, structures(index), "")
+            Return If(Integer.TryParse(PymtStructure, index) AndAlso index >= 0 AndAlso index < structures.Length, structures(index), "")
         End Function
 
         Public Function GetSecAgentCode(ByVal SecAgentCode As String) As DSProLonBo.BoLonSecAgentSdfDataTable Implements IRadarLoanService.GetSecAgentCode
