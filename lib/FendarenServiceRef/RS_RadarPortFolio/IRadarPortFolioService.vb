@@ -22,7 +22,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Sub DeleteEInvoiceCPByCPCode(ByVal CounterPartyCode As String)
         <OperationContract()>
-        Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal arg1 As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String)
+        Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal InvoiceType As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String)
         <OperationContract()>
         Function FENNODEX_AIMS_GenerateCAVC_Inc(ByVal DtBizDate As Date, ByVal CAVCDateFrom As String, ByVal CAVCDateTo As String, ByRef Result As String) As Boolean
         <OperationContract()>
@@ -98,7 +98,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Function GetGSTAmtNServAmtbyTBDateNShortGL(ByVal MainMonth As String, ByVal LongGL As String, ByVal ShortGL As String) As DsProGenBo.pvBoAAADailyTrialBalanceMstGetGSTDataTable
         <OperationContract()>
-        Function GetGSTByUploadFlag(ByVal arg0 As Integer) As DataTable
+        Function GetGSTByUploadFlag(ByVal UploadFlag As Integer) As DataTable
         <OperationContract()>
         Function GetGSTClientSdfByClientCode(ByVal ClientCode As String) As DsProGenGST.aaAAAGSTClientSdfDataTable
         <OperationContract()>
@@ -134,21 +134,21 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Function GetSettlementView(ByVal ProductType As String, ByVal SettleDate As Date, ByVal FundCode As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable
         <OperationContract()>
-        Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable
+        Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal TrnCode As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable
         <OperationContract()>
         Function GetsettleTrnByAccDate(ByVal ToShortDateString As Date) As DsProGenBo.BoAAASettlementTrnDataTable
         <OperationContract()>
-        Function GetSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable
+        Function GetSettMasterDetails(ByVal qEventTrxID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal FromDate As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable
         <OperationContract()>
-        Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal arg4 As String) As DsProGenBo.BoAAAPositionMstHstDataTable
+        Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal ProductType As String) As DsProGenBo.BoAAAPositionMstHstDataTable
         <OperationContract()>
-        Function GetTranbyAssetClassTrnCodeFundStock(ByVal arg0 As String, ByVal arg1 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable
+        Function GetTranbyAssetClassTrnCodeFundStock(ByVal AssetClass As String, ByVal TrnCode As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable
         <OperationContract()>
         Function GetTranByEventID(ByVal EditTrnID As String) As DsProGenBo.BoAAAPositionTrnDataTable
         <OperationContract()>
         Function GetTranByTradeDate(ByVal DateValue As Date, ByVal FundCode As String, ByVal StockCode As String, ByVal ProductType As String) As DsProGenBo.BoAAAPositionTrnDataTable
         <OperationContract()>
-        Function GetTranSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable
+        Function GetTranSettMasterDetails(ByVal qEventTrxID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal FromDate As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable
         <OperationContract()>
         Function GetUnReversedTrnByTradeDateandProductType(ByVal TranDate As Date, ByVal ProductType As String) As DsProGenBo.v_BoAAAPositionTrnDataTable
         <OperationContract()>
@@ -166,7 +166,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Sub IRSFixing(ByVal DtOri As DataTable, ByVal FixDate As Date, ByVal AutoSettle As Boolean, ByVal IntInAdv As Boolean)
         <OperationContract()>
-        Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double
+        Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal IsFRA As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double
         <OperationContract()>
         Function LoadFWDHoldingbyFundNStock(ByVal qFundCode As String, ByVal qStockCode As String, ByVal qMasterID As String) As DataTable
         <OperationContract()>
@@ -184,7 +184,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Function SaveFundExpensesPaymentByPaymentIDAction(ByVal DT As DataTable, ByVal Message As String) As Boolean
         <OperationContract()>
-        Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal arg4 As Boolean, ByVal arg5 As Boolean) As Boolean
+        Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal IsSplit As Boolean, ByVal IsBatch As Boolean) As Boolean
         <OperationContract()>
         Sub SELDALIX_LoadCSV_AgentMiscCommTran()
         <OperationContract()>
@@ -202,7 +202,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Sub Update_aaEqtFreezeTrnLog(ByVal dsFrzTrnLog As DsProEqtBo.aaEqtFreezeTrnLogDataTable)
         <OperationContract()>
-        Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal arg2 As String, ByVal GetIPAddress As String)
+        Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal WorkflowID As String, ByVal GetIPAddress As String)
         <OperationContract()>
         Sub UpdateaaAAASqlEnqSdf(ByVal DTTemplate As dsSDFGeneral.aaAAASqlEnqSdfDataTable)
         <OperationContract()>
@@ -232,7 +232,7 @@ Namespace RS_RadarPortFolio
         <OperationContract()>
         Sub UpdateSettlementTrnBySettleIDForCshMaturity(ByVal SettleID As String, ByVal AdjNewProcess As Double)
         <OperationContract()>
-        Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean
+        Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal BackDated As Boolean, ByVal placedDate As Date, ByVal PayMode As String, ByVal PayRef As String, ByVal Remarks As String) As Boolean
         <OperationContract()>
         Function UpdateSettleTranByDate(ByVal DT As DsProGenBo.BoAAASettlementTrnDataTable) As Boolean
         <OperationContract()>

@@ -44,8 +44,8 @@ Namespace RS_RadarPortFolio
             Channel.DeleteEInvoiceCPByCPCode(CounterPartyCode)
         End Sub
 
-        Public Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal arg1 As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String) Implements IRadarPortFolioService.EInvoiceTmpInsert
-            Channel.EInvoiceTmpInsert(dt, arg1, rgAction, CompanyId, yyMMdd)
+        Public Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal InvoiceType As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String) Implements IRadarPortFolioService.EInvoiceTmpInsert
+            Channel.EInvoiceTmpInsert(dt, InvoiceType, rgAction, CompanyId, yyMMdd)
         End Sub
 
         Public Function FENNODEX_AIMS_GenerateCAVC_Inc(ByVal DtBizDate As Date, ByVal CAVCDateFrom As String, ByVal CAVCDateTo As String, ByRef Result As String) As Boolean Implements IRadarPortFolioService.FENNODEX_AIMS_GenerateCAVC_Inc
@@ -196,8 +196,8 @@ Namespace RS_RadarPortFolio
             Return Channel.GetGSTAmtNServAmtbyTBDateNShortGL(MainMonth, LongGL, ShortGL)
         End Function
 
-        Public Function GetGSTByUploadFlag(ByVal arg0 As Integer) As DataTable Implements IRadarPortFolioService.GetGSTByUploadFlag
-            Return Channel.GetGSTByUploadFlag(arg0)
+        Public Function GetGSTByUploadFlag(ByVal UploadFlag As Integer) As DataTable Implements IRadarPortFolioService.GetGSTByUploadFlag
+            Return Channel.GetGSTByUploadFlag(UploadFlag)
         End Function
 
         Public Function GetGSTClientSdfByClientCode(ByVal ClientCode As String) As DsProGenGST.aaAAAGSTClientSdfDataTable Implements IRadarPortFolioService.GetGSTClientSdfByClientCode
@@ -268,24 +268,24 @@ Namespace RS_RadarPortFolio
             Return Channel.GetSettlementView(ProductType, SettleDate, FundCode, StockCode)
         End Function
 
-        Public Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementViewbyTrnCode
-            Return Channel.GetSettlementViewbyTrnCode(arg0, SettleDate, arg2, arg3, StockCode)
+        Public Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal TrnCode As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementViewbyTrnCode
+            Return Channel.GetSettlementViewbyTrnCode(arg0, SettleDate, TrnCode, arg3, StockCode)
         End Function
 
         Public Function GetsettleTrnByAccDate(ByVal ToShortDateString As Date) As DsProGenBo.BoAAASettlementTrnDataTable Implements IRadarPortFolioService.GetsettleTrnByAccDate
             Return Channel.GetsettleTrnByAccDate(ToShortDateString)
         End Function
 
-        Public Function GetSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetSettMasterDetails
-            Return Channel.GetSettMasterDetails(arg0, arg1, arg2, arg3)
+        Public Function GetSettMasterDetails(ByVal qEventTrxID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal FromDate As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetSettMasterDetails
+            Return Channel.GetSettMasterDetails(qEventTrxID, FundCode, StockCode, FromDate)
         End Function
 
-        Public Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal arg4 As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetStock
-            Return Channel.GetStock(arg0, FundCode, StockCode, MasterID, arg4)
+        Public Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal ProductType As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetStock
+            Return Channel.GetStock(arg0, FundCode, StockCode, MasterID, ProductType)
         End Function
 
-        Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal arg0 As String, ByVal arg1 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranbyAssetClassTrnCodeFundStock
-            Return Channel.GetTranbyAssetClassTrnCodeFundStock(arg0, arg1, FundCode, StockCode, Startdate)
+        Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal AssetClass As String, ByVal TrnCode As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranbyAssetClassTrnCodeFundStock
+            Return Channel.GetTranbyAssetClassTrnCodeFundStock(AssetClass, TrnCode, FundCode, StockCode, Startdate)
         End Function
 
         Public Function GetTranByEventID(ByVal EditTrnID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranByEventID
@@ -296,8 +296,8 @@ Namespace RS_RadarPortFolio
             Return Channel.GetTranByTradeDate(DateValue, FundCode, StockCode, ProductType)
         End Function
 
-        Public Function GetTranSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetTranSettMasterDetails
-            Return Channel.GetTranSettMasterDetails(arg0, arg1, arg2, arg3)
+        Public Function GetTranSettMasterDetails(ByVal qEventTrxID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal FromDate As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetTranSettMasterDetails
+            Return Channel.GetTranSettMasterDetails(qEventTrxID, FundCode, StockCode, FromDate)
         End Function
 
         Public Function GetUnReversedTrnByTradeDateandProductType(ByVal TranDate As Date, ByVal ProductType As String) As DsProGenBo.v_BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetUnReversedTrnByTradeDateandProductType
@@ -332,8 +332,8 @@ Namespace RS_RadarPortFolio
             Channel.IRSFixing(DtOri, FixDate, AutoSettle, IntInAdv)
         End Sub
 
-        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double Implements IRadarPortFolioService.IRSInterest
-            Return Channel.IRSInterest(qMasterID, UnitFaceValue, calcFloatRate, FixedRate, NCD, LCD, NCD2, PurchaseDate, MaturityDate, DayCountBasis, Frequency, CSwapCurr, arg12, MinValue, calcFloatRate2)
+        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal IsFRA As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double Implements IRadarPortFolioService.IRSInterest
+            Return Channel.IRSInterest(qMasterID, UnitFaceValue, calcFloatRate, FixedRate, NCD, LCD, NCD2, PurchaseDate, MaturityDate, DayCountBasis, Frequency, CSwapCurr, IsFRA, MinValue, calcFloatRate2)
         End Function
 
         Public Function LoadFWDHoldingbyFundNStock(ByVal qFundCode As String, ByVal qStockCode As String, ByVal qMasterID As String) As DataTable Implements IRadarPortFolioService.LoadFWDHoldingbyFundNStock
@@ -368,8 +368,8 @@ Namespace RS_RadarPortFolio
             Return Channel.SaveFundExpensesPaymentByPaymentIDAction(DT, Message)
         End Function
 
-        Public Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal arg4 As Boolean, ByVal arg5 As Boolean) As Boolean Implements IRadarPortFolioService.SaveSplitCorpEvtTrn
-            Return Channel.SaveSplitCorpEvtTrn(DTSO, AccDate, RevDate, mnRemarks, arg4, arg5)
+        Public Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal IsSplit As Boolean, ByVal IsBatch As Boolean) As Boolean Implements IRadarPortFolioService.SaveSplitCorpEvtTrn
+            Return Channel.SaveSplitCorpEvtTrn(DTSO, AccDate, RevDate, mnRemarks, IsSplit, IsBatch)
         End Function
 
         Public Sub SELDALIX_LoadCSV_AgentMiscCommTran() Implements IRadarPortFolioService.SELDALIX_LoadCSV_AgentMiscCommTran
@@ -404,8 +404,8 @@ Namespace RS_RadarPortFolio
             Channel.Update_aaEqtFreezeTrnLog(dsFrzTrnLog)
         End Sub
 
-        Public Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal arg2 As String, ByVal GetIPAddress As String) Implements IRadarPortFolioService.Update_Workflow_API
-            Channel.Update_Workflow_API(ThirdPartyRefId, qFundCode, arg2, GetIPAddress)
+        Public Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal WorkflowID As String, ByVal GetIPAddress As String) Implements IRadarPortFolioService.Update_Workflow_API
+            Channel.Update_Workflow_API(ThirdPartyRefId, qFundCode, WorkflowID, GetIPAddress)
         End Sub
 
         Public Sub UpdateaaAAASqlEnqSdf(ByVal DTTemplate As dsSDFGeneral.aaAAASqlEnqSdfDataTable) Implements IRadarPortFolioService.UpdateaaAAASqlEnqSdf
@@ -464,8 +464,8 @@ Namespace RS_RadarPortFolio
             Channel.UpdateSettlementTrnBySettleIDForCshMaturity(SettleID, AdjNewProcess)
         End Sub
 
-        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
-            Return Channel.UpdateSettlementTrnbyTrnID(arrHdr, arg1, placedDate, arg3, arg4, arg5)
+        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal BackDated As Boolean, ByVal placedDate As Date, ByVal PayMode As String, ByVal PayRef As String, ByVal Remarks As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
+            Return Channel.UpdateSettlementTrnbyTrnID(arrHdr, BackDated, placedDate, PayMode, PayRef, Remarks)
         End Function
 
         Public Function UpdateSettleTranByDate(ByVal DT As DsProGenBo.BoAAASettlementTrnDataTable) As Boolean Implements IRadarPortFolioService.UpdateSettleTranByDate

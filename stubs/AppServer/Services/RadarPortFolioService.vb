@@ -69,7 +69,7 @@ Namespace Services
             Delete("aaAAAEInvoiceCounterPartySdf", "CounterPartyCode", CounterPartyCode)
         End Sub
 
-        Public Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal arg1 As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String) Implements IRadarPortFolioService.EInvoiceTmpInsert
+        Public Sub EInvoiceTmpInsert(ByVal dt As DataTable, ByVal InvoiceType As String, ByVal rgAction As Integer, ByVal CompanyId As String, ByVal yyMMdd As String) Implements IRadarPortFolioService.EInvoiceTmpInsert
             ' A plain stand-in: the server writes the invoices or credit notes chosen into the file of the
             ' e-invoice system (the EInvFilePath setting), an outside system that is not here.
         End Sub
@@ -340,8 +340,8 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetGSTByUploadFlag(ByVal arg0 As Integer) As DataTable Implements IRadarPortFolioService.GetGSTByUploadFlag
-            Return Listing("BoAAAGSTPaymentTrn", "UploadFlag", arg0.ToString())
+        Public Function GetGSTByUploadFlag(ByVal UploadFlag As Integer) As DataTable Implements IRadarPortFolioService.GetGSTByUploadFlag
+            Return Listing("BoAAAGSTPaymentTrn", "UploadFlag", UploadFlag.ToString())
         End Function
 
         Public Function GetGSTClientSdfByClientCode(ByVal ClientCode As String) As DsProGenGST.aaAAAGSTClientSdfDataTable Implements IRadarPortFolioService.GetGSTClientSdfByClientCode
@@ -459,7 +459,7 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal arg2 As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementViewbyTrnCode
+        Public Function GetSettlementViewbyTrnCode(ByVal arg0 As String, ByVal SettleDate As Date, ByVal TrnCode As String, ByVal arg3 As String, ByVal StockCode As String) As DsProGenBo.v_BoAAASettlementTrnReversalDataTable Implements IRadarPortFolioService.GetSettlementViewbyTrnCode
             ' The settlements not reversed.
             Dim result As DsProGenBo.v_BoAAASettlementTrnReversalDataTable = ListRows(New DsProGenBo.v_BoAAASettlementTrnReversalDataTable, "qStockCode", KeyOrAll(StockCode))
             For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(AddressOf Reversed).ToArray()
@@ -473,10 +473,10 @@ Namespace Services
             Return ListRows(New DsProGenBo.BoAAASettlementTrnDataTable, "AccDate", ToShortDateString.Date)
         End Function
 
-        Public Function GetSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetSettMasterDetails
+        Public Function GetSettMasterDetails(ByVal qEventTrxID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal FromDate As Date) As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetSettMasterDetails
             ' The settlements of the transaction given (its SettleID), or of the fund and stock.
-            Dim result As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable = ListRows(New dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable, "qFundCode", KeyOrAll(arg1))
-            Dim settleIDs As List(Of String) = GetTranSettMasterDetails(arg0, arg1, arg2, arg3).Rows.Cast(Of DataRow).Select(Function(r) Text(r("SettleID"))).ToList()
+            Dim result As dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable = ListRows(New dsProGenBo.pBoAAAPositionSettMasterDetailSelectDataTable, "qFundCode", KeyOrAll(FundCode))
+            Dim settleIDs As List(Of String) = GetTranSettMasterDetails(qEventTrxID, FundCode, StockCode, FromDate).Rows.Cast(Of DataRow).Select(Function(r) Text(r("SettleID"))).ToList()
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
                 If Not settleIDs.Contains(Text(row("qSettleID"))) OrElse Reversed(row) Then row.Delete()
 
@@ -485,12 +485,12 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal arg4 As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetStock
+        Public Function GetStock(ByVal arg0 As Integer, ByVal FundCode As String, ByVal StockCode As String, ByVal MasterID As String, ByVal ProductType As String) As DsProGenBo.BoAAAPositionMstHstDataTable Implements IRadarPortFolioService.GetStock
             Return ListRows(New DsProGenBo.BoAAAPositionMstHstDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qMasterID", KeyOrAll(MasterID))
         End Function
 
-        Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal arg0 As String, ByVal arg1 As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranbyAssetClassTrnCodeFundStock
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qTrnCode", arg1, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
+        Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal AssetClass As String, ByVal TrnCode As String, ByVal FundCode As String, ByVal StockCode As String, ByVal Startdate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranbyAssetClassTrnCodeFundStock
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qTrnCode", TrnCode, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
         End Function
 
         Public Function GetTranByEventID(ByVal EditTrnID As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements IRadarPortFolioService.GetTranByEventID
@@ -501,11 +501,11 @@ Namespace Services
             Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "TradeDate", DateValue.Date, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qProductType", KeyOrAll(ProductType))
         End Function
 
-        Public Function GetTranSettMasterDetails(ByVal arg0 As String, ByVal arg1 As String, ByVal arg2 As String, ByVal arg3 As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetTranSettMasterDetails
+        Public Function GetTranSettMasterDetails(ByVal qEventTrxID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal FromDate As Date) As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable Implements IRadarPortFolioService.GetTranSettMasterDetails
             ' The transactions not reversed of that ID, or of the fund and stock traded from that date on.
-            Dim result As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable = ListRows(New dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable, "qEventTrxID", KeyOrAll(arg0), "qFundCode", KeyOrAll(arg1), "qStockCode", KeyOrAll(arg2))
+            Dim result As dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable = ListRows(New dsProGenBo.pBoAAAPositionTranSettMasterDetailSelectDataTable, "qEventTrxID", KeyOrAll(qEventTrxID), "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode))
             For Each row As DataRow In result.Rows.Cast(Of DataRow).ToArray()
-                If (result.Columns.Contains("ReversalFlag") AndAlso Text(row("ReversalFlag")) = "1") OrElse Not InRange(row, "TradeDate", arg3, Date.MaxValue.AddDays(-1)) Then row.Delete()
+                If (result.Columns.Contains("ReversalFlag") AndAlso Text(row("ReversalFlag")) = "1") OrElse Not InRange(row, "TradeDate", FromDate, Date.MaxValue.AddDays(-1)) Then row.Delete()
             Next
             result.AcceptChanges()
             Return result
@@ -583,13 +583,13 @@ Namespace Services
             Next
         End Sub
 
-        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal arg12 As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double Implements IRadarPortFolioService.IRSInterest
+        Public Function IRSInterest(ByVal qMasterID As String, ByVal UnitFaceValue As Double, ByVal calcFloatRate As Decimal, ByVal FixedRate As Decimal, ByVal NCD As Date, ByVal LCD As Date, ByVal NCD2 As Date, ByVal PurchaseDate As Date, ByVal MaturityDate As Date, ByVal DayCountBasis As Integer, ByVal Frequency As String, ByVal CSwapCurr As String, ByVal IsFRA As Boolean, ByVal MinValue As Date, ByVal calcFloatRate2 As Decimal) As Double Implements IRadarPortFolioService.IRSInterest
             ' The period's net settlement on the face value: the float rate less the fixed rate (fractions) over
             ' the period from LCD to NCD on the day-count basis, so a holding receiving the float leg (a positive
-            ' face value) gains when the float rate is above the fixed. An FRA's (arg12) is paid on its pay date
+            ' face value) gains when the float rate is above the fixed. An FRA's (IsFRA) is paid on its pay date
             ' (MinValue), discounted from there to NCD at the float rate (calcFloatRate2). Rounded as the currency is.
             Dim interest As Double = UnitFaceValue * CDbl(calcFloatRate - FixedRate) * YearFraction(LCD, NCD, DayCountBasis)
-            If arg12 AndAlso MinValue > Date.MinValue AndAlso MinValue < NCD Then interest /= 1 + CDbl(calcFloatRate2) * YearFraction(MinValue, NCD, DayCountBasis)
+            If IsFRA AndAlso MinValue > Date.MinValue AndAlso MinValue < NCD Then interest /= 1 + CDbl(calcFloatRate2) * YearFraction(MinValue, NCD, DayCountBasis)
             Return New UtilityService().CurrencyRound(CDec(interest), CSwapCurr)
         End Function
 
@@ -642,8 +642,8 @@ Namespace Services
             Return True
         End Function
 
-        Public Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal arg4 As Boolean, ByVal arg5 As Boolean) As Boolean Implements IRadarPortFolioService.SaveSplitCorpEvtTrn
-            ' The rows come as the screen holds them (not marked changed). A split (arg4) sends each event's balance
+        Public Function SaveSplitCorpEvtTrn(ByVal DTSO As DsProEqtBo.spGetCorpEvtSplitDataDataTable, ByVal AccDate As Date, ByVal RevDate As Date, ByVal mnRemarks As String, ByVal IsSplit As Boolean, ByVal IsBatch As Boolean) As Boolean Implements IRadarPortFolioService.SaveSplitCorpEvtTrn
+            ' The rows come as the screen holds them (not marked changed). A split (IsSplit) sends each event's balance
             ' and new lines: they replace the lines stored for the event, booked on AccDate (with the remarks
             ' entered, the batch sends none), and the event's transaction is marked split (qTranMethod 1). An edit
             ' sends the original (_Ori) rows with their counterparty and contract note changed.
@@ -651,28 +651,28 @@ Namespace Services
             For Each sEventID As String In DTSO.Rows.Cast(Of DataRow).Select(Function(r) Text(r("EventID"))).Distinct().ToArray()
                 Dim ori As DataRow = store.Select().FirstOrDefault(Function(r) Same(r("EventID"), sEventID) AndAlso Same(r("SplitType"), "_Ori"))
                 If ori Is Nothing Then Return False
-                If arg4 Then
+                If IsSplit Then
                     For Each line As DataRow In store.Select().Where(Function(r) Same(r("EventID"), sEventID) AndAlso Not Same(r("SplitType"), "_Ori")).ToArray()
                         store.Rows.Remove(line)
                     Next
                 End If
                 For Each sent As DataRow In DTSO.Rows.Cast(Of DataRow).Where(Function(r) Same(r("EventID"), sEventID))
                     Dim target As DataRow = ori
-                    If arg4 Then
+                    If IsSplit Then
                         target = store.NewRow()
                         target.ItemArray = ori.ItemArray
                     End If
                     For Each column As DataColumn In DTSO.Columns
                         If store.Columns.Contains(column.ColumnName) AndAlso Not IsDBNull(sent(column)) Then target(column.ColumnName) = ToType(sent(column), store.Columns(column.ColumnName).DataType)
                     Next
-                    If arg4 Then
+                    If IsSplit Then
                         target("AccDate") = ToType(AccDate, store.Columns("AccDate").DataType)
-                        If Not arg5 Then target("Remarks") = mnRemarks
+                        If Not IsBatch Then target("Remarks") = mnRemarks
                         store.Rows.Add(target)
                     End If
                 Next
                 For Each trn As DataRow In Table("v_BoAAAPositionTrn").Select().Where(Function(r) Same(r("qEventTrxID"), sEventID))
-                    If arg4 Then
+                    If IsSplit Then
                         trn("qTranMethod") = "1"
                     Else
                         trn("qCPCode") = ori("qCPCode")
@@ -767,7 +767,7 @@ Namespace Services
             Save(dsFrzTrnLog)
         End Sub
 
-        Public Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal arg2 As String, ByVal GetIPAddress As String) Implements IRadarPortFolioService.Update_Workflow_API
+        Public Sub Update_Workflow_API(ByVal ThirdPartyRefId As String, ByVal qFundCode As String, ByVal WorkflowID As String, ByVal GetIPAddress As String) Implements IRadarPortFolioService.Update_Workflow_API
             ' A plain stand-in: the server queues the order's workflow step for the API of the outside
             ' investor platform, which is not here.
         End Sub
@@ -863,7 +863,7 @@ Namespace Services
             SetOn(SettlementTables, "qSettleID", SettleID, "SettleAmt", AdjNewProcess)
         End Sub
 
-        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal arg1 As Boolean, ByVal placedDate As Date, ByVal arg3 As String, ByVal arg4 As String, ByVal arg5 As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
+        Public Function UpdateSettlementTrnbyTrnID(ByVal arrHdr As String(), ByVal BackDated As Boolean, ByVal placedDate As Date, ByVal PayMode As String, ByVal PayRef As String, ByVal Remarks As String) As Boolean Implements IRadarPortFolioService.UpdateSettlementTrnbyTrnID
             ' Each record is "event id,amount,0,bank account,CSH": the maturing placement of that event is
             ' settled, so the maturity listings show it settled (SettFlag 1), a placement Cash Deal Entry
             ' saved (its cash event, which Load Maturity offers) as a stored one. False when no record names
