@@ -10,7 +10,7 @@ Namespace RS_RadarReport
         <OperationContract()>
         Function GetProcSetting(ByVal cmbProcName As String) As dsClReportWizard.aaAAARptUserRptProcSettingDataTable
         <OperationContract()>
-        Function GetDynamicReportData(ByVal p1 As Integer, ByVal fn_GetMonthEndDate As String, ByVal p3 As String, ByVal p4 As String, ByVal GetBoBizDate As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String) As DataTable
+        Function GetDynamicReportData(ByVal QueryType As Integer, ByVal fn_GetMonthEndDate As String, ByVal FieldList As String, ByVal FilterField As String, ByVal GetBoBizDate As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable
         <OperationContract()>
         Function GetReportWizardRecord(ByVal v_sRepID As String) As dsSDFGeneral.aaAAARepWizSdfDataTable
         <OperationContract()>
@@ -22,7 +22,7 @@ Namespace RS_RadarReport
         <OperationContract()>
         Function GetReportTemplateByName(ByVal v_sRptName As String) As dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable
         <OperationContract()>
-        Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal p5 As String) As Integer
+        Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal exportFormat As String) As Integer
         <OperationContract()>
         Function GetCollateEmailByMailGroup(ByVal ov_sMailGrp As String) As dsSDFGeneral._RptMailListDataTable
         <OperationContract()>
@@ -58,7 +58,7 @@ Namespace RS_RadarReport
         <OperationContract()>
         Sub SaveReportGroup(ByVal dtGroup As dsSDFGeneral._ReportWizardTreeDataTable, ByVal dtList As DataTable)
         <OperationContract()>
-        Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable
+        Function GetRptDataDependencyList(ByVal Replace As String, ByVal SpName As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable
         <OperationContract()>
         Sub UpdateRptType(ByVal cmbRptType As String, ByVal txtRptTypeDesc As String, ByVal TableName As String)
         <OperationContract()>
@@ -66,19 +66,19 @@ Namespace RS_RadarReport
         <OperationContract()>
         Function GetReportType(ByVal cmbRptType As String) As DataTable
         <OperationContract()>
-        Sub CreateRptTemplate(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String)
+        Sub CreateRptTemplate(ByVal sRptName As String, ByVal sRptType As String, ByVal sRptTitle As String, ByVal sTableName As String, ByVal sProcedure As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String)
         <OperationContract()>
-        Sub DeleteRptTemplate(ByVal p1 As String)
+        Sub DeleteRptTemplate(ByVal sRptName As String)
         <OperationContract()>
         Sub SaveProcSetting(ByVal cmbProcName As String, ByVal CmbProcType As String, ByVal MemoQuery As String, ByVal str_Param As String, ByVal str_AutoValue As String, ByVal str_Path As String, ByVal str_Template As String, ByVal str_FileType As String, ByVal str_DefValue As String, ByVal str_CaptionValue As String)
         <OperationContract()>
         Sub DeleteProcSetting(ByVal cmbProcName As String)
         <OperationContract()>
-        Sub UserReportParamTag(ByVal cmbRptName As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String)
+        Sub UserReportParamTag(ByVal cmbRptName As String, ByVal ParamList As String, ByVal ParamTag As String, ByVal ParamControl As String, ByVal ParamDefVal As String)
         <OperationContract()>
-        Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal p10 As Date, ByVal u_id As String)
+        Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal KeyInDate As Date, ByVal u_id As String)
         <OperationContract()>
-        Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal p5 As Date, ByVal u_id As String)
+        Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal KeyInDate As Date, ByVal u_id As String)
         <OperationContract()>
         Function GetaaAAARptQuerySdfByRepID(ByVal dxDefault As String) As DataTable
         <OperationContract()>

@@ -20,8 +20,8 @@ Namespace RS_RadarReport
             Return Channel.GetProcSetting(cmbProcName)
         End Function
 
-        Public Function GetDynamicReportData(ByVal p1 As Integer, ByVal fn_GetMonthEndDate As String, ByVal p3 As String, ByVal p4 As String, ByVal GetBoBizDate As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String) As DataTable Implements IRadarReportService.GetDynamicReportData
-            Return Channel.GetDynamicReportData(p1, fn_GetMonthEndDate, p3, p4, GetBoBizDate, p6, p7, p8)
+        Public Function GetDynamicReportData(ByVal QueryType As Integer, ByVal fn_GetMonthEndDate As String, ByVal FieldList As String, ByVal FilterField As String, ByVal GetBoBizDate As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable Implements IRadarReportService.GetDynamicReportData
+            Return Channel.GetDynamicReportData(QueryType, fn_GetMonthEndDate, FieldList, FilterField, GetBoBizDate, FilterOperator, p7, OrderBy)
         End Function
 
         Public Function GetReportWizardRecord(ByVal v_sRepID As String) As dsSDFGeneral.aaAAARepWizSdfDataTable Implements IRadarReportService.GetReportWizardRecord
@@ -44,8 +44,8 @@ Namespace RS_RadarReport
             Return Channel.GetReportTemplateByName(v_sRptName)
         End Function
 
-        Public Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal p5 As String) As Integer Implements IRadarReportService.SplitReportPreviewByKeyAndExport
-            Return Channel.SplitReportPreviewByKeyAndExport(sRptID, sParam, sParamVal, exportPath, p5)
+        Public Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal exportFormat As String) As Integer Implements IRadarReportService.SplitReportPreviewByKeyAndExport
+            Return Channel.SplitReportPreviewByKeyAndExport(sRptID, sParam, sParamVal, exportPath, exportFormat)
         End Function
 
         Public Function GetCollateEmailByMailGroup(ByVal ov_sMailGrp As String) As dsSDFGeneral._RptMailListDataTable Implements IRadarReportService.GetCollateEmailByMailGroup
@@ -146,8 +146,8 @@ Namespace RS_RadarReport
             Channel.SaveReportGroup(dtGroup, dtList)
         End Sub
 
-        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable Implements IRadarReportService.GetRptDataDependencyList
-            Return Channel.GetRptDataDependencyList(Replace, p2)
+        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal SpName As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable Implements IRadarReportService.GetRptDataDependencyList
+            Return Channel.GetRptDataDependencyList(Replace, SpName)
         End Function
 
         Public Sub UpdateRptType(ByVal cmbRptType As String, ByVal txtRptTypeDesc As String, ByVal TableName As String) Implements IRadarReportService.UpdateRptType
@@ -192,18 +192,18 @@ Namespace RS_RadarReport
             Return Channel.GetReportType(cmbRptType)
         End Function
 
-        Public Sub CreateRptTemplate(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String) Implements IRadarReportService.CreateRptTemplate
-            Channel.CreateRptTemplate(p1, p2, p3, p4, p5, sNameOth, sValue, sValueOth, snRow, sqPrintSpecial, p11)
+        Public Sub CreateRptTemplate(ByVal sRptName As String, ByVal sRptType As String, ByVal sRptTitle As String, ByVal sTableName As String, ByVal sProcedure As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String) Implements IRadarReportService.CreateRptTemplate
+            Channel.CreateRptTemplate(sRptName, sRptType, sRptTitle, sTableName, sProcedure, sNameOth, sValue, sValueOth, snRow, sqPrintSpecial, p11)
         End Sub
 
         Public Event CreateRptTemplateCompleted As EventHandler(Of System.ComponentModel.AsyncCompletedEventArgs)
 
-        Public Sub CreateRptTemplateAsync(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String)
+        Public Sub CreateRptTemplateAsync(ByVal sRptName As String, ByVal sRptType As String, ByVal sRptTitle As String, ByVal sTableName As String, ByVal sProcedure As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String)
             Dim operation As System.ComponentModel.AsyncOperation = System.ComponentModel.AsyncOperationManager.CreateOperation(Nothing)
             Threading.ThreadPool.QueueUserWorkItem(Sub(state)
                                                        Dim failure As Exception = Nothing
                                                        Try
-                                                           CreateRptTemplate(p1, p2, p3, p4, p5, sNameOth, sValue, sValueOth, snRow, sqPrintSpecial, p11)
+                                                           CreateRptTemplate(sRptName, sRptType, sRptTitle, sTableName, sProcedure, sNameOth, sValue, sValueOth, snRow, sqPrintSpecial, p11)
                                                        Catch ex As Exception
                                                            failure = ex
                                                        End Try
@@ -211,18 +211,18 @@ Namespace RS_RadarReport
                                                    End Sub)
         End Sub
 
-        Public Sub DeleteRptTemplate(ByVal p1 As String) Implements IRadarReportService.DeleteRptTemplate
-            Channel.DeleteRptTemplate(p1)
+        Public Sub DeleteRptTemplate(ByVal sRptName As String) Implements IRadarReportService.DeleteRptTemplate
+            Channel.DeleteRptTemplate(sRptName)
         End Sub
 
         Public Event DeleteRptTemplateCompleted As EventHandler(Of System.ComponentModel.AsyncCompletedEventArgs)
 
-        Public Sub DeleteRptTemplateAsync(ByVal p1 As String)
+        Public Sub DeleteRptTemplateAsync(ByVal sRptName As String)
             Dim operation As System.ComponentModel.AsyncOperation = System.ComponentModel.AsyncOperationManager.CreateOperation(Nothing)
             Threading.ThreadPool.QueueUserWorkItem(Sub(state)
                                                        Dim failure As Exception = Nothing
                                                        Try
-                                                           DeleteRptTemplate(p1)
+                                                           DeleteRptTemplate(sRptName)
                                                        Catch ex As Exception
                                                            failure = ex
                                                        End Try
@@ -268,18 +268,18 @@ Namespace RS_RadarReport
                                                    End Sub)
         End Sub
 
-        Public Sub UserReportParamTag(ByVal cmbRptName As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String) Implements IRadarReportService.UserReportParamTag
-            Channel.UserReportParamTag(cmbRptName, p2, p3, p4, p5)
+        Public Sub UserReportParamTag(ByVal cmbRptName As String, ByVal ParamList As String, ByVal ParamTag As String, ByVal ParamControl As String, ByVal ParamDefVal As String) Implements IRadarReportService.UserReportParamTag
+            Channel.UserReportParamTag(cmbRptName, ParamList, ParamTag, ParamControl, ParamDefVal)
         End Sub
 
         Public Event UserReportParamTagCompleted As EventHandler(Of System.ComponentModel.AsyncCompletedEventArgs)
 
-        Public Sub UserReportParamTagAsync(ByVal cmbRptName As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String)
+        Public Sub UserReportParamTagAsync(ByVal cmbRptName As String, ByVal ParamList As String, ByVal ParamTag As String, ByVal ParamControl As String, ByVal ParamDefVal As String)
             Dim operation As System.ComponentModel.AsyncOperation = System.ComponentModel.AsyncOperationManager.CreateOperation(Nothing)
             Threading.ThreadPool.QueueUserWorkItem(Sub(state)
                                                        Dim failure As Exception = Nothing
                                                        Try
-                                                           UserReportParamTag(cmbRptName, p2, p3, p4, p5)
+                                                           UserReportParamTag(cmbRptName, ParamList, ParamTag, ParamControl, ParamDefVal)
                                                        Catch ex As Exception
                                                            failure = ex
                                                        End Try
@@ -287,12 +287,12 @@ Namespace RS_RadarReport
                                                    End Sub)
         End Sub
 
-        Public Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal p10 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportWizardRecord
-            Channel.InsertReportWizardRecord(sRptID, sRptDescription, sCaption, sCtlType, sDefValue, sParamName, sRptPath, sSubSearch, sParamVisible, p10, u_id)
+        Public Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal KeyInDate As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportWizardRecord
+            Channel.InsertReportWizardRecord(sRptID, sRptDescription, sCaption, sCtlType, sDefValue, sParamName, sRptPath, sSubSearch, sParamVisible, KeyInDate, u_id)
         End Sub
 
-        Public Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal p5 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportTableRecord
-            Channel.InsertReportTableRecord(sRptID, sArrayParamName, sArrayCaption, sArraySubSearch, p5, u_id)
+        Public Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal KeyInDate As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportTableRecord
+            Channel.InsertReportTableRecord(sRptID, sArrayParamName, sArrayCaption, sArraySubSearch, KeyInDate, u_id)
         End Sub
 
         Public Function GetaaAAARptQuerySdfByRepID(ByVal dxDefault As String) As DataTable Implements IRadarReportService.GetaaAAARptQuerySdfByRepID

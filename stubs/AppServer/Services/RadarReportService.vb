@@ -21,30 +21,30 @@ Namespace Services
         ''' by the last argument. A source that joins tables and type 2 (a database function) answer
         ''' an empty table.
         ''' </summary>
-        Public Function GetDynamicReportData(ByVal p1 As Integer, ByVal fn_GetMonthEndDate As String, ByVal p3 As String, ByVal p4 As String, ByVal GetBoBizDate As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String) As DataTable Implements IRadarReportService.GetDynamicReportData
+        Public Function GetDynamicReportData(ByVal QueryType As Integer, ByVal fn_GetMonthEndDate As String, ByVal FieldList As String, ByVal FilterField As String, ByVal GetBoBizDate As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable Implements IRadarReportService.GetDynamicReportData
             Dim result As New DataTable("GetDynamicReportData")
             Dim source As String = If(fn_GetMonthEndDate, "").Trim()
-            If p1 <> 1 OrElse source = "" OrElse source.Contains(" ") Then Return result
+            If QueryType <> 1 OrElse source = "" OrElse source.Contains(" ") Then Return result
             Dim store As DataTable = Table(source)
             Dim fields As New List(Of String)
-            If String.IsNullOrEmpty(p3) OrElse p3.Trim() = "*" Then
+            If String.IsNullOrEmpty(FieldList) OrElse FieldList.Trim() = "*" Then
                 fields.AddRange(store.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
             Else
-                fields.AddRange(p3.Split("|"c).Select(Function(f) f.Trim()))
+                fields.AddRange(FieldList.Split("|"c).Select(Function(f) f.Trim()))
             End If
             For Each f In fields
                 result.Columns.Add(f, If(store.Columns.Contains(f), store.Columns(f).DataType, GetType(String)))
             Next
             Dim rows As IEnumerable(Of DataRow) = store.Rows.Cast(Of DataRow)()
-            If Not String.IsNullOrEmpty(p4) Then
-                Dim notEqual As Boolean = (If(p6, "=").Trim() = "<>")
-                rows = If(store.Columns.Contains(p4), rows.Where(Function(r) Same(r(p4), GetBoBizDate) Xor notEqual).ToList(), New List(Of DataRow))
+            If Not String.IsNullOrEmpty(FilterField) Then
+                Dim notEqual As Boolean = (If(FilterOperator, "=").Trim() = "<>")
+                rows = If(store.Columns.Contains(FilterField), rows.Where(Function(r) Same(r(FilterField), GetBoBizDate) Xor notEqual).ToList(), New List(Of DataRow))
             End If
             For Each r In rows
                 result.Rows.Add(fields.Select(Function(f) If(store.Columns.Contains(f), r(f), DBNull.Value)).ToArray())
             Next
-            If Not String.IsNullOrEmpty(p8) AndAlso result.Columns.Contains(p8) Then
-                result.DefaultView.Sort = p8
+            If Not String.IsNullOrEmpty(OrderBy) AndAlso result.Columns.Contains(OrderBy) Then
+                result.DefaultView.Sort = OrderBy
                 result = result.DefaultView.ToTable("GetDynamicReportData")
             End If
             result.AcceptChanges()
@@ -88,7 +88,7 @@ Namespace Services
             Return Rows(New dsSDFGeneral.aaAAARptWizardTemplateSaveDataTable, "vaRptName", v_sRptName)
         End Function
 
-        Public Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal p5 As String) As Integer Implements IRadarReportService.SplitReportPreviewByKeyAndExport
+        Public Function SplitReportPreviewByKeyAndExport(ByVal sRptID As String, ByVal sParam As String, ByVal sParamVal As String, ByVal exportPath As String, ByVal exportFormat As String) As Integer Implements IRadarReportService.SplitReportPreviewByKeyAndExport
             ' Plain stand-in: the server's report engine renders and splits the reports, which is not here; none is exported.
             Return 0
         End Function
@@ -350,8 +350,8 @@ Namespace Services
             tree.AcceptChanges()
         End Sub
 
-        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal p2 As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable Implements IRadarReportService.GetRptDataDependencyList
-            Return Rows(New dsSDFGeneral.aaAAARptDataDependencyListDataTable, "qRptName", Replace, "sp_Name", p2)
+        Public Function GetRptDataDependencyList(ByVal Replace As String, ByVal SpName As String) As dsSDFGeneral.aaAAARptDataDependencyListDataTable Implements IRadarReportService.GetRptDataDependencyList
+            Return Rows(New dsSDFGeneral.aaAAARptDataDependencyListDataTable, "qRptName", Replace, "sp_Name", SpName)
         End Function
 
         ''' <summary>
@@ -388,16 +388,16 @@ Namespace Services
         ''' Saves the user report under its name (p1): report type, title, source table, the query
         ''' built on it and the fields shown (sValue, a|b|c); a new report has no editors or viewers yet.
         ''' </summary>
-        Public Sub CreateRptTemplate(ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String) Implements IRadarReportService.CreateRptTemplate
-            Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", p1, "qRptType", p2, "vaRptTitle", p3, "nvTableName", p4, "nvProcedure", p5, "nvDisplay", sValue)
-            Dim saved As DataRow = Table("aaAAARptWizardTemplateSave").Select().First(Function(r) Same(r("vaRptName"), p1))
+        Public Sub CreateRptTemplate(ByVal sRptName As String, ByVal sRptType As String, ByVal sRptTitle As String, ByVal sTableName As String, ByVal sProcedure As String, ByVal sNameOth As String, ByVal sValue As String, ByVal sValueOth As String, ByVal snRow As String, ByVal sqPrintSpecial As String, ByVal p11 As String) Implements IRadarReportService.CreateRptTemplate
+            Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", sRptName, "qRptType", sRptType, "vaRptTitle", sRptTitle, "nvTableName", sTableName, "nvProcedure", sProcedure, "nvDisplay", sValue)
+            Dim saved As DataRow = Table("aaAAARptWizardTemplateSave").Select().First(Function(r) Same(r("vaRptName"), sRptName))
             For Each column As String In {"EditorList", "ViewerList"}
-                If Not saved.Table.Columns.Contains(column) OrElse IsDBNull(saved(column)) Then Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", p1, column, "")
+                If Not saved.Table.Columns.Contains(column) OrElse IsDBNull(saved(column)) Then Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", sRptName, column, "")
             Next
         End Sub
 
-        Public Sub DeleteRptTemplate(ByVal p1 As String) Implements IRadarReportService.DeleteRptTemplate
-            Delete("aaAAARptWizardTemplateSave", "vaRptName", p1)
+        Public Sub DeleteRptTemplate(ByVal sRptName As String) Implements IRadarReportService.DeleteRptTemplate
+            Delete("aaAAARptWizardTemplateSave", "vaRptName", sRptName)
         End Sub
 
         Public Sub SaveProcSetting(ByVal cmbProcName As String, ByVal CmbProcType As String, ByVal MemoQuery As String, ByVal str_Param As String, ByVal str_AutoValue As String, ByVal str_Path As String, ByVal str_Template As String, ByVal str_FileType As String, ByVal str_DefValue As String, ByVal str_CaptionValue As String) Implements IRadarReportService.SaveProcSetting
@@ -410,17 +410,17 @@ Namespace Services
 
         ' Keeps a user-defined report's parameters on its template: the list (name,caption|...),
         ' the look-up tags, the control types and the default values, each "|"-separated.
-        Public Sub UserReportParamTag(ByVal cmbRptName As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As String) Implements IRadarReportService.UserReportParamTag
-            Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", cmbRptName, "UDParamList", p2, "UDParamTag", p3, "UDParamControl", p4, "UDParamDefVal", p5)
+        Public Sub UserReportParamTag(ByVal cmbRptName As String, ByVal ParamList As String, ByVal ParamTag As String, ByVal ParamControl As String, ByVal ParamDefVal As String) Implements IRadarReportService.UserReportParamTag
+            Upsert("aaAAARptWizardTemplateSave", 1, "vaRptName", cmbRptName, "UDParamList", ParamList, "UDParamTag", ParamTag, "UDParamControl", ParamControl, "UDParamDefVal", ParamDefVal)
         End Sub
 
-        Public Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal p10 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportWizardRecord
-            Upsert("aaAAARepWizSdf", 1, "qRepID", sRptID, "RepDesc", sRptDescription, "ArrCaption", sCaption, "ArrCtlType", sCtlType, "ArrDefValue", sDefValue, "ArrParamName", sParamName, "RptPath", sRptPath, "SubSearchInfo", sSubSearch, "Visible", sParamVisible, "KeyInDate", p10, "KeyInBy", u_id)
+        Public Sub InsertReportWizardRecord(ByVal sRptID As String, ByVal sRptDescription As String, ByVal sCaption As String, ByVal sCtlType As String, ByVal sDefValue As String, ByVal sParamName As String, ByVal sRptPath As String, ByVal sSubSearch As String, ByVal sParamVisible As String, ByVal KeyInDate As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportWizardRecord
+            Upsert("aaAAARepWizSdf", 1, "qRepID", sRptID, "RepDesc", sRptDescription, "ArrCaption", sCaption, "ArrCtlType", sCtlType, "ArrDefValue", sDefValue, "ArrParamName", sParamName, "RptPath", sRptPath, "SubSearchInfo", sSubSearch, "Visible", sParamVisible, "KeyInDate", KeyInDate, "KeyInBy", u_id)
         End Sub
 
         ''' <summary>Keeps one table (query) of a layout report: its name, query text and type (D data, L look-up); saved again it is replaced.</summary>
-        Public Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal p5 As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportTableRecord
-            Upsert("aaAAARptQuerySdf", 2, "qRepID", sRptID, "TableName", sArrayParamName, "Query", sArrayCaption, "Type", sArraySubSearch, "KeyInDate", p5, "KeyInBy", u_id)
+        Public Sub InsertReportTableRecord(ByVal sRptID As String, ByVal sArrayParamName As String, ByVal sArrayCaption As String, ByVal sArraySubSearch As String, ByVal KeyInDate As Date, ByVal u_id As String) Implements IRadarReportService.InsertReportTableRecord
+            Upsert("aaAAARptQuerySdf", 2, "qRepID", sRptID, "TableName", sArrayParamName, "Query", sArrayCaption, "Type", sArraySubSearch, "KeyInDate", KeyInDate, "KeyInBy", u_id)
         End Sub
 
         ''' <summary>The report's tables (queries): report ID, table name, query and type, in that order, as the wizard reads them.</summary>
