@@ -6,7 +6,7 @@ Namespace RS_RadarStock
     <ServiceContract()>
     Partial Public Interface IRadarStockService
         <OperationContract()>
-        Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal arg4 As Boolean)
+        Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal Withdrawal As Boolean)
         <OperationContract()>
         Function CheckExistStrategyOrder() As Boolean
         <OperationContract()>
@@ -106,7 +106,7 @@ Namespace RS_RadarStock
         <OperationContract()>
         Function GetFoEqtOrderStockList_CD() As DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable
         <OperationContract()>
-        Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal arg0 As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable
+        Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal StartFlag As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable
         <OperationContract()>
         Function GetFoEqtPositionTrn_CTM_Broker_Date_Cycle(ByVal qCPCode As String, ByVal DtTradeDate As Date, ByVal LocalForeign As Integer) As DsProEqtFo.FoEqtPositionTrn_CTMDataTable
         <OperationContract()>
@@ -152,7 +152,7 @@ Namespace RS_RadarStock
         <OperationContract()>
         Function GetFundsByStrategy(ByVal ChkCmbMng As String) As DataTable
         <OperationContract()>
-        Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal arg2 As String, ByVal Exchange As String) As DataTable
+        Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal FMCType As String, ByVal Exchange As String) As DataTable
         <OperationContract()>
         Function GetLatestLimitEngine(ByVal BS As String, ByVal arg1 As String, ByVal OrderPrice As Double, ByVal Stock As String, ByVal DT As DataTable, ByVal SaveCheck As Boolean, ByVal arg6 As Boolean) As DataTable
         <OperationContract()>
@@ -180,17 +180,17 @@ Namespace RS_RadarStock
         <OperationContract()>
         Function GetNAVTWRRByFundDate(ByVal GetBoBizDate As Date, ByVal qFundCode As String) As DsProGenBo.BoAAANavTwrrHstDataTable
         <OperationContract()>
-        Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal arg1 As Boolean) As DataTable
+        Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal IsReAllocation As Boolean) As DataTable
         <OperationContract()>
         Function GetOrderDataTableForAmendment(ByVal RefNo As String) As DataTable
         <OperationContract()>
         Function GetPoolFundAllocationSummary() As DsProEqtFo.PoolFundAllocationSummaryDataTable
         <OperationContract()>
-        Function GetPoolFundCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal
+        Function GetPoolFundCashAvailable(ByVal Strategy As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal
         <OperationContract()>
-        Function GetPoolFundCashAvailableListing(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable
+        Function GetPoolFundCashAvailableListing(ByVal Strategy As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable
         <OperationContract()>
-        Function GetPoolFundCashAvailableListing_Sell(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable
+        Function GetPoolFundCashAvailableListing_Sell(ByVal Strategy As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable
         <OperationContract()>
         Function GetPoolRTCCurrentHolding(ByVal qFundCode As String, ByVal Sec As String) As Decimal
         <OperationContract()>
@@ -222,7 +222,7 @@ Namespace RS_RadarStock
         <OperationContract()>
         Function SaveOrderSingleFund(ByVal DT As DataTable, ByVal FundCode As String) As Boolean
         <OperationContract()>
-        Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal arg2 As String, ByVal ExchangeRate As Double) As Boolean
+        Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal Strategy As String, ByVal ExchangeRate As Double) As Boolean
         <OperationContract()>
         Sub UpdateAllocatedPoolTradeByMultipleStkTrnID(ByVal SelectedTranList As String)
         <OperationContract()>

@@ -12,8 +12,8 @@ Namespace RS_RadarStock
             MyBase.New(binding, remoteAddress)
         End Sub
 
-        Public Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal arg4 As Boolean) Implements IRadarStockService.AddRTCOrder
-            Channel.AddRTCOrder(FundCode, qStockCode, UnitFaceValue, PriceCurr, arg4)
+        Public Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal Withdrawal As Boolean) Implements IRadarStockService.AddRTCOrder
+            Channel.AddRTCOrder(FundCode, qStockCode, UnitFaceValue, PriceCurr, Withdrawal)
         End Sub
 
         Public Function CheckExistStrategyOrder() As Boolean Implements IRadarStockService.CheckExistStrategyOrder
@@ -212,8 +212,8 @@ Namespace RS_RadarStock
             Return Channel.GetFoEqtOrderStockList_CD()
         End Function
 
-        Public Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal arg0 As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable Implements IRadarStockService.GetFoEqtPositionMst_BrokerByStartFlag
-            Return Channel.GetFoEqtPositionMst_BrokerByStartFlag(arg0)
+        Public Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal StartFlag As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable Implements IRadarStockService.GetFoEqtPositionMst_BrokerByStartFlag
+            Return Channel.GetFoEqtPositionMst_BrokerByStartFlag(StartFlag)
         End Function
 
         Public Function GetFoEqtPositionTrn_CTM_Broker_Date_Cycle(ByVal qCPCode As String, ByVal DtTradeDate As Date, ByVal LocalForeign As Integer) As DsProEqtFo.FoEqtPositionTrn_CTMDataTable Implements IRadarStockService.GetFoEqtPositionTrn_CTM_Broker_Date_Cycle
@@ -304,8 +304,8 @@ Namespace RS_RadarStock
             Return Channel.GetFundsByStrategy(ChkCmbMng)
         End Function
 
-        Public Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal arg2 As String, ByVal Exchange As String) As DataTable Implements IRadarStockService.GetFundValidBrokers
-            Return Channel.GetFundValidBrokers(U_ID, FMC, arg2, Exchange)
+        Public Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal FMCType As String, ByVal Exchange As String) As DataTable Implements IRadarStockService.GetFundValidBrokers
+            Return Channel.GetFundValidBrokers(U_ID, FMC, FMCType, Exchange)
         End Function
 
         Public Function GetLatestLimitEngine(ByVal BS As String, ByVal arg1 As String, ByVal OrderPrice As Double, ByVal Stock As String, ByVal DT As DataTable, ByVal SaveCheck As Boolean, ByVal arg6 As Boolean) As DataTable Implements IRadarStockService.GetLatestLimitEngine
@@ -360,8 +360,8 @@ Namespace RS_RadarStock
             Return Channel.GetNAVTWRRByFundDate(GetBoBizDate, qFundCode)
         End Function
 
-        Public Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal arg1 As Boolean) As DataTable Implements IRadarStockService.GetOrderDataTableForAllocation
-            Return Channel.GetOrderDataTableForAllocation(Result, arg1)
+        Public Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal IsReAllocation As Boolean) As DataTable Implements IRadarStockService.GetOrderDataTableForAllocation
+            Return Channel.GetOrderDataTableForAllocation(Result, IsReAllocation)
         End Function
 
         Public Function GetOrderDataTableForAmendment(ByVal RefNo As String) As DataTable Implements IRadarStockService.GetOrderDataTableForAmendment
@@ -372,16 +372,16 @@ Namespace RS_RadarStock
             Return Channel.GetPoolFundAllocationSummary()
         End Function
 
-        Public Function GetPoolFundCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal Implements IRadarStockService.GetPoolFundCashAvailable
-            Return Channel.GetPoolFundCashAvailable(arg0, arg1, arg2)
+        Public Function GetPoolFundCashAvailable(ByVal Strategy As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal Implements IRadarStockService.GetPoolFundCashAvailable
+            Return Channel.GetPoolFundCashAvailable(Strategy, arg1, arg2)
         End Function
 
-        Public Function GetPoolFundCashAvailableListing(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing
-            Return Channel.GetPoolFundCashAvailableListing(arg0, CashPct, TotalUnitDone, Price, TotalExpenses, ExchangeRate, TotalNetProceed, SubPoolList, SubPoolAllocation)
+        Public Function GetPoolFundCashAvailableListing(ByVal Strategy As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing
+            Return Channel.GetPoolFundCashAvailableListing(Strategy, CashPct, TotalUnitDone, Price, TotalExpenses, ExchangeRate, TotalNetProceed, SubPoolList, SubPoolAllocation)
         End Function
 
-        Public Function GetPoolFundCashAvailableListing_Sell(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing_Sell
-            Return Channel.GetPoolFundCashAvailableListing_Sell(arg0, CashPct, TotalUnitDone, Price, TotalExpenses, StockCode, ExchangeRate, TotalNetProceed, SubPoolList, SubPoolAllocation)
+        Public Function GetPoolFundCashAvailableListing_Sell(ByVal Strategy As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing_Sell
+            Return Channel.GetPoolFundCashAvailableListing_Sell(Strategy, CashPct, TotalUnitDone, Price, TotalExpenses, StockCode, ExchangeRate, TotalNetProceed, SubPoolList, SubPoolAllocation)
         End Function
 
         Public Function GetPoolRTCCurrentHolding(ByVal qFundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetPoolRTCCurrentHolding
@@ -444,8 +444,8 @@ Namespace RS_RadarStock
             Return Channel.SaveOrderSingleFund(DT, FundCode)
         End Function
 
-        Public Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal arg2 As String, ByVal ExchangeRate As Double) As Boolean Implements IRadarStockService.SaveRTCAllocation
-            Return Channel.SaveRTCAllocation(tableValue, StockCode, arg2, ExchangeRate)
+        Public Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal Strategy As String, ByVal ExchangeRate As Double) As Boolean Implements IRadarStockService.SaveRTCAllocation
+            Return Channel.SaveRTCAllocation(tableValue, StockCode, Strategy, ExchangeRate)
         End Function
 
         Public Sub UpdateAllocatedPoolTradeByMultipleStkTrnID(ByVal SelectedTranList As String) Implements IRadarStockService.UpdateAllocatedPoolTradeByMultipleStkTrnID

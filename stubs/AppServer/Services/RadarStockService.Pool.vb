@@ -155,11 +155,11 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetPoolFundCashAvailableListing(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing
+        Public Function GetPoolFundCashAvailableListing(ByVal Strategy As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_ListingDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing
             Return PoolSplit(New DsProEqtFo.PoolFundCashAvailable_ListingDataTable, "", CashPct, TotalUnitDone, Price, TotalExpenses, ExchangeRate, TotalNetProceed, SubPoolList)
         End Function
 
-        Public Function GetPoolFundCashAvailableListing_Sell(ByVal arg0 As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing_Sell
+        Public Function GetPoolFundCashAvailableListing_Sell(ByVal Strategy As String, ByVal CashPct As String, ByVal TotalUnitDone As Double, ByVal Price As Double, ByVal TotalExpenses As Double, ByVal StockCode As String, ByVal ExchangeRate As Double, ByVal TotalNetProceed As Double, ByVal SubPoolList As String, ByVal SubPoolAllocation As String) As DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable Implements IRadarStockService.GetPoolFundCashAvailableListing_Sell
             Return PoolSplit(New DsProEqtFo.PoolFundCashAvailable_Listing_SellDataTable, StockCode, CashPct, TotalUnitDone, Price, TotalExpenses, ExchangeRate, TotalNetProceed, SubPoolList)
         End Function
 
@@ -223,7 +223,7 @@ Namespace Services
         ''' The allocation sheet saved (its columns as PoolSplit lays them out; the totals and blank rows name no
         ''' fund): each fund's share with units is kept for the stock (PoolFundAllocation) with the trade's rate.
         ''' </summary>
-        Public Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal arg2 As String, ByVal ExchangeRate As Double) As Boolean Implements IRadarStockService.SaveRTCAllocation
+        Public Function SaveRTCAllocation(ByVal tableValue As DataTable, ByVal StockCode As String, ByVal Strategy As String, ByVal ExchangeRate As Double) As Boolean Implements IRadarStockService.SaveRTCAllocation
             For Each row As DataRow In tableValue.Rows
                 Dim fundCode As String = If(Text(row(0)), "").Trim()
                 If fundCode = "" OrElse Num(row(5)) <= 0 OrElse Find("qFundCode", "aaAAAFundSdf", "qFundCode", fundCode) Is Nothing Then Continue For

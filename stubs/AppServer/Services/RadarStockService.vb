@@ -6,10 +6,10 @@ Namespace Services
     Partial Public Class RadarStockService
         Implements IRadarStockService
 
-        Public Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal arg4 As Boolean) Implements IRadarStockService.AddRTCOrder
-            ' One order of the fund in the stock (a negative quantity sells) at the price given; arg4 marks a
+        Public Sub AddRTCOrder(ByVal FundCode As String, ByVal qStockCode As String, ByVal UnitFaceValue As Double, ByVal PriceCurr As Double, ByVal Withdrawal As Boolean) Implements IRadarStockService.AddRTCOrder
+            ' One order of the fund in the stock (a negative quantity sells) at the price given; Withdrawal marks a
             ' withdrawal order.
-            AddPoolOrder(FundCode, qStockCode, UnitFaceValue, PriceCurr, arg4)
+            AddPoolOrder(FundCode, qStockCode, UnitFaceValue, PriceCurr, Withdrawal)
         End Sub
 
         Public Function CheckExistStrategyOrder() As Boolean Implements IRadarStockService.CheckExistStrategyOrder
@@ -321,9 +321,9 @@ Namespace Services
             Return ListRows(New DsProEqtFo.pv_FoEqtPositionTrnSecuritySdfSelectDataTable)
         End Function
 
-        Public Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal arg0 As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable Implements IRadarStockService.GetFoEqtPositionMst_BrokerByStartFlag
+        Public Function GetFoEqtPositionMst_BrokerByStartFlag(ByVal StartFlag As Boolean) As DsProEqtFo.FoEqtPositionMst_BrokerDataTable Implements IRadarStockService.GetFoEqtPositionMst_BrokerByStartFlag
             ' The broker holdings flagged (or not) as the starting holdings entered by Initial.
-            Return ListRows(New DsProEqtFo.FoEqtPositionMst_BrokerDataTable, "StartFlag", arg0)
+            Return ListRows(New DsProEqtFo.FoEqtPositionMst_BrokerDataTable, "StartFlag", StartFlag)
         End Function
 
         Public Function GetFoEqtPositionTrn_CTM_Broker_Date_Cycle(ByVal qCPCode As String, ByVal DtTradeDate As Date, ByVal LocalForeign As Integer) As DsProEqtFo.FoEqtPositionTrn_CTMDataTable Implements IRadarStockService.GetFoEqtPositionTrn_CTM_Broker_Date_Cycle
@@ -483,8 +483,8 @@ Namespace Services
             Return result
         End Function
 
-        Public Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal arg2 As String, ByVal Exchange As String) As DataTable Implements IRadarStockService.GetFundValidBrokers
-            ' One row a fund asked for: the fund FMC (arg2 C), or the funds of the managers (F), fund
+        Public Function GetFundValidBrokers(ByVal U_ID As String, ByVal FMC As String, ByVal FMCType As String, ByVal Exchange As String) As DataTable Implements IRadarStockService.GetFundValidBrokers
+            ' One row a fund asked for: the fund FMC (FMCType C), or the funds of the managers (F), fund
             ' groups (FG) or strategies (S) FMC names; FundCode, then whether each of the user's five
             ' favourite brokers (Broker1..5) is a counterparty that deals (type 1 broker or 3 bank).
             Dim result As New DataTable("ValidBroker")
@@ -496,7 +496,7 @@ Namespace Services
                 Dim broker As String = If(fav Is Nothing, "", Text(fav("Broker" & i)))
                 valid.Add({"1", "3"}.Contains(Find("qCPType", "aaAAACounterPartySdf", "qCPCode", broker)))
             Next
-            Dim funds As String() = If({"F", "FG", "S"}.Contains(arg2), FundsOf(arg2, FMC).Select(Function(f) Text(f("qFundCode"))).ToArray(), {FMC})
+            Dim funds As String() = If({"F", "FG", "S"}.Contains(FMCType), FundsOf(FMCType, FMC).Select(Function(f) Text(f("qFundCode"))).ToArray(), {FMC})
             For Each fundCode As String In funds
                 result.Rows.Add({CObj(fundCode)}.Concat(valid).ToArray())
             Next
@@ -705,9 +705,9 @@ Namespace Services
             Return ListRows(New DsProGenBo.BoAAANavTwrrHstDataTable, "qFundCode", KeyOrAll(qFundCode))
         End Function
 
-        Public Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal arg1 As Boolean) As DataTable Implements IRadarStockService.GetOrderDataTableForAllocation
-            ' arg1: re-allocating, the quantities allocated already are the ones edited.
-            Return OrderGroupRows(Result, arg1)
+        Public Function GetOrderDataTableForAllocation(ByVal Result As String, ByVal IsReAllocation As Boolean) As DataTable Implements IRadarStockService.GetOrderDataTableForAllocation
+            ' IsReAllocation: re-allocating, the quantities allocated already are the ones edited.
+            Return OrderGroupRows(Result, IsReAllocation)
         End Function
 
         Public Function GetOrderDataTableForAmendment(ByVal RefNo As String) As DataTable Implements IRadarStockService.GetOrderDataTableForAmendment
@@ -769,8 +769,8 @@ Namespace Services
         ' The pool's cash: the cash available of the funds that follow a strategy (the pool orders' funds;
         ' the pool's name, arg0, names no stored strategy). The pool cash (arg1 0) and the cash balance
         ' (arg1 1) are the same figure: the start-of-day cash available is the only cash the store holds.
-        Public Function GetPoolFundCashAvailable(ByVal arg0 As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal Implements IRadarStockService.GetPoolFundCashAvailable
-            Return FundsOf("S", arg0).Sum(Function(f) GetFundCashAvailable(Text(f("qFundCode")), ""))
+        Public Function GetPoolFundCashAvailable(ByVal Strategy As String, ByVal arg1 As Integer, ByVal arg2 As String) As Decimal Implements IRadarStockService.GetPoolFundCashAvailable
+            Return FundsOf("S", Strategy).Sum(Function(f) GetFundCashAvailable(Text(f("qFundCode")), ""))
         End Function
 
         Public Function GetPoolRTCCurrentHolding(ByVal qFundCode As String, ByVal Sec As String) As Decimal Implements IRadarStockService.GetPoolRTCCurrentHolding
