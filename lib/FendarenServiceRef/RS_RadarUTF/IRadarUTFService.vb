@@ -16,7 +16,7 @@ Namespace RS_RadarUTF
         <OperationContract()>
         Sub DeleteIncomeDistMethodByStock(ByVal StockCode As String)
         <OperationContract()>
-        Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String
+        Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal FileFormat As String) As String
         <OperationContract()>
         Function GenerateRSPDeductionFile(ByVal U_ID As String) As String
         <OperationContract()>
@@ -94,13 +94,13 @@ Namespace RS_RadarUTF
         <OperationContract()>
         Function GetUnitRounding(ByVal FundCode As String) As Integer
         <OperationContract()>
-        Function GetUnitTransferByGroupID(ByVal arg0 As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable
+        Function GetUnitTransferByGroupID(ByVal UTFGroupID As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable
         <OperationContract()>
         Function GetUTFCommisionChargesRate(ByVal ValueDate As Date, ByVal FundCode As String, ByVal AgentCode As String, ByVal AccountCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Override As Boolean, ByVal UpfrontRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable
         <OperationContract()>
         Function GetUTFEditingByqTrnCode(ByVal Mode As String) As DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable
         <OperationContract()>
-        Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable
+        Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal StartDate As String, ByVal EndDate As String) As DataTable
         <OperationContract()>
         Function GetUTFEvtDeclareIDLookUp(ByVal EvtDeclareID As String) As DsProUTFFo.aaUTFCorporateEventDataTable
         <OperationContract()>
@@ -154,9 +154,9 @@ Namespace RS_RadarUTF
         <OperationContract()>
         Sub UpdateFoUTFPositionTrn(ByVal UTFData As DsProUTFFo.FoUTFPositionTrnDataTable)
         <OperationContract()>
-        Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal arg1 As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean
+        Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal Action As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean
         <OperationContract()>
-        Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal arg0 As String, ByVal qUTFTrnID As String)
+        Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal Status As String, ByVal qUTFTrnID As String)
         <OperationContract()>
         Sub UpdateIncomeDistMethodSdf(ByVal objDt As DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable)
         <OperationContract()>
@@ -168,7 +168,7 @@ Namespace RS_RadarUTF
         <OperationContract()>
         Function UpdateUTFCorpEvt(ByVal aUTFCorporateEventDataTable As DsProUTFFo.aaUTFCorporateEventDataTable, ByVal NewRec As Boolean) As String
         <OperationContract()>
-        Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal arg1 As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date)
+        Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal CurSeq As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date)
         <OperationContract()>
         Function UploadCRCNToOP(ByVal DT As DsProUTFFo.pGetCrCnSumbyValueDateDataTable, ByRef ErrMsg As String) As Boolean
         <OperationContract()>

@@ -32,8 +32,8 @@ Namespace RS_RadarUTF
             Channel.DeleteIncomeDistMethodByStock(StockCode)
         End Sub
 
-        Public Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarUTFService.EmailOrderSlip
-            Return Channel.EmailOrderSlip(FundGrpCode, Subject, SendTo, CC, Line1, Line2, Line3, Line4, Line5, arg9)
+        Public Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal FileFormat As String) As String Implements IRadarUTFService.EmailOrderSlip
+            Return Channel.EmailOrderSlip(FundGrpCode, Subject, SendTo, CC, Line1, Line2, Line3, Line4, Line5, FileFormat)
         End Function
 
         Public Function GenerateRSPDeductionFile(ByVal U_ID As String) As String Implements IRadarUTFService.GenerateRSPDeductionFile
@@ -188,8 +188,8 @@ Namespace RS_RadarUTF
             Return Channel.GetUnitRounding(FundCode)
         End Function
 
-        Public Function GetUnitTransferByGroupID(ByVal arg0 As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable Implements IRadarUTFService.GetUnitTransferByGroupID
-            Return Channel.GetUnitTransferByGroupID(arg0)
+        Public Function GetUnitTransferByGroupID(ByVal UTFGroupID As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable Implements IRadarUTFService.GetUnitTransferByGroupID
+            Return Channel.GetUnitTransferByGroupID(UTFGroupID)
         End Function
 
         Public Function GetUTFCommisionChargesRate(ByVal ValueDate As Date, ByVal FundCode As String, ByVal AgentCode As String, ByVal AccountCode As String, ByVal CampaignCode As String, ByVal GrossProceed As Double, ByVal TrnCode As String, ByVal Override As Boolean, ByVal UpfrontRate As Decimal) As DsProUTFFo.sp_GetCommisionChargesRateDataTable Implements IRadarUTFService.GetUTFCommisionChargesRate
@@ -200,8 +200,8 @@ Namespace RS_RadarUTF
             Return Channel.GetUTFEditingByqTrnCode(Mode)
         End Function
 
-        Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarUTFService.GetUTFEntryView
-            Return Channel.GetUTFEntryView(Acc, FundCode, arg2, arg3)
+        Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal StartDate As String, ByVal EndDate As String) As DataTable Implements IRadarUTFService.GetUTFEntryView
+            Return Channel.GetUTFEntryView(Acc, FundCode, StartDate, EndDate)
         End Function
 
         Public Function GetUTFEvtDeclareIDLookUp(ByVal EvtDeclareID As String) As DsProUTFFo.aaUTFCorporateEventDataTable Implements IRadarUTFService.GetUTFEvtDeclareIDLookUp
@@ -308,12 +308,12 @@ Namespace RS_RadarUTF
             Channel.UpdateFoUTFPositionTrn(UTFData)
         End Sub
 
-        Public Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal arg1 As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UpdateFoUTFPositionTrnOrderIDByTrnID
-            Return Channel.UpdateFoUTFPositionTrnOrderIDByTrnID(selectedUTFOrders, arg1, ValueDate, ErrMsg)
+        Public Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal Action As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UpdateFoUTFPositionTrnOrderIDByTrnID
+            Return Channel.UpdateFoUTFPositionTrnOrderIDByTrnID(selectedUTFOrders, Action, ValueDate, ErrMsg)
         End Function
 
-        Public Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal arg0 As String, ByVal qUTFTrnID As String) Implements IRadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID
-            Channel.UpdateFoUTFPositionTrnStatusByTrnID(arg0, qUTFTrnID)
+        Public Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal Status As String, ByVal qUTFTrnID As String) Implements IRadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID
+            Channel.UpdateFoUTFPositionTrnStatusByTrnID(Status, qUTFTrnID)
         End Sub
 
         Public Sub UpdateIncomeDistMethodSdf(ByVal objDt As DsProUTFFo.aaUTFIncomeDistMethodSdfDataTable) Implements IRadarUTFService.UpdateIncomeDistMethodSdf
@@ -336,8 +336,8 @@ Namespace RS_RadarUTF
             Return Channel.UpdateUTFCorpEvt(aUTFCorporateEventDataTable, NewRec)
         End Function
 
-        Public Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal arg1 As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date) Implements IRadarUTFService.UpdateUTFProcessGrpData
-            Channel.UpdateUTFProcessGrpData(UTFProcessGrp, arg1, bizdate, ProcessDate)
+        Public Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal CurSeq As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date) Implements IRadarUTFService.UpdateUTFProcessGrpData
+            Channel.UpdateUTFProcessGrpData(UTFProcessGrp, CurSeq, bizdate, ProcessDate)
         End Sub
 
         Public Function UploadCRCNToOP(ByVal DT As DsProUTFFo.pGetCrCnSumbyValueDateDataTable, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UploadCRCNToOP

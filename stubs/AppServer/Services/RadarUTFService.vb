@@ -73,7 +73,7 @@ Namespace Services
         ''' (Files.MailSlip): its grouped orders (GroupedOrders, as the form lists them). Answers DONE,
         ''' else the reason it was not sent.
         ''' </summary>
-        Public Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal arg9 As String) As String Implements IRadarUTFService.EmailOrderSlip
+        Public Function EmailOrderSlip(ByVal FundGrpCode As String, ByVal Subject As String, ByVal SendTo As String, ByVal CC As String, ByVal Line1 As String, ByVal Line2 As String, ByVal Line3 As String, ByVal Line4 As String, ByVal Line5 As String, ByVal FileFormat As String) As String Implements IRadarUTFService.EmailOrderSlip
             Try
                 Dim slip As New DataTable("OrderSlip")
                 For Each name As String In {"Order", "Fund", "Fund House", "UTF", "Transaction", "Units", "Amount"}
@@ -84,7 +84,7 @@ Namespace Services
                     slip.Rows.Add(order("qUTFOrderID"), order("qFundCode"), order("qCPCode"), order("qStockCode"), order("qTrnCode"), shown(order("TranUnit")), shown(order("NetInvAmt")))
                 Next
                 If slip.Rows.Count = 0 Then Return "No grouped order of fund group " & FundGrpCode & " to send."
-                Files.MailSlip(slip, "Order Slip", "OrderSlip_" & FundGrpCode, Subject, SendTo, CC, {Line1, Line2, Line3, Line4, Line5}, arg9)
+                Files.MailSlip(slip, "Order Slip", "OrderSlip_" & FundGrpCode, Subject, SendTo, CC, {Line1, Line2, Line3, Line4, Line5}, FileFormat)
                 Return "DONE"
             Catch ex As Exception
                 Return ex.Message
@@ -418,9 +418,9 @@ Namespace Services
 
         ''' <summary>The unit transfers of the group ID given (a pattern, %% for all): one row a transfer, its
         ''' out leg (UK) and in leg (UJ) joined by their group ID (ID), as Unit Transfer lists and edits them.</summary>
-        Public Function GetUnitTransferByGroupID(ByVal arg0 As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable Implements IRadarUTFService.GetUnitTransferByGroupID
+        Public Function GetUnitTransferByGroupID(ByVal UTFGroupID As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable Implements IRadarUTFService.GetUnitTransferByGroupID
             Dim result As New DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable
-            Dim legs As DsProUTFFo.FoUTFPositionTrnDataTable = Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qUTFGroupID", arg0)
+            Dim legs As DsProUTFFo.FoUTFPositionTrnDataTable = Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qUTFGroupID", UTFGroupID)
             For Each out As DataRow In legs.Select("qTrnCode = 'UK'")
                 Dim into As DataRow = legs.Select("qTrnCode = 'UJ' AND qUTFGroupID = '" & Text(out("qUTFGroupID")).Replace("'", "''") & "'").FirstOrDefault()
                 If into Is Nothing Then Continue For
@@ -519,7 +519,7 @@ Namespace Services
 
         ''' <summary>The orders of the account and fund ("%%" for all), as the columns of the order table and the names the view joins
         ''' (the account's fund name, the unit trust's name; the original account code as stored, else none).</summary>
-        Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal arg2 As String, ByVal arg3 As String) As DataTable Implements IRadarUTFService.GetUTFEntryView
+        Public Function GetUTFEntryView(ByVal Acc As String, ByVal FundCode As String, ByVal StartDate As String, ByVal EndDate As String) As DataTable Implements IRadarUTFService.GetUTFEntryView
             Dim view As New DataTable("FoUTFPositionTrn")
             view.Merge(Filtered(New DsProUTFFo.FoUTFPositionTrnDataTable, "qFundCode", Acc, "qStockCode", FundCode))
             For Each name As String In {"FundName", "StockName", "OriAccountCode"}
@@ -797,10 +797,10 @@ Namespace Services
 
         ''' <summary>Groups the orders sent (one new order ID per fund, UTF and transaction code), or with
         ''' mode "Clear" takes them out of their orders again; ErrMsg tells what was done.</summary>
-        Public Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal arg1 As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UpdateFoUTFPositionTrnOrderIDByTrnID
+        Public Function UpdateFoUTFPositionTrnOrderIDByTrnID(ByVal selectedUTFOrders As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable, ByVal Action As String, ByVal ValueDate As String, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UpdateFoUTFPositionTrnOrderIDByTrnID
             Dim orderIDs As New Dictionary(Of String, String)
             For Each order As DataRow In selectedUTFOrders.Rows
-                If arg1 = "Clear" Then
+                If Action = "Clear" Then
                     Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", order("qUTFTrnID"), "qUTFOrderID", "", "GroupingFlag", 0)
                 Else
                     Dim key As String = Text(order("qFundCode")) & "|" & Text(order("qStockCode")) & "|" & Text(order("qTrnCode"))
@@ -808,18 +808,18 @@ Namespace Services
                     Upsert("FoUTFPositionTrn", 1, "qUTFTrnID", order("qUTFTrnID"), "qUTFOrderID", orderIDs(key), "GroupingFlag", 1)
                 End If
             Next
-            ErrMsg = selectedUTFOrders.Rows.Count & If(arg1 = "Clear", " UTF order(s) ungrouped.", " UTF order(s) grouped into " & orderIDs.Count & " order(s).")
+            ErrMsg = selectedUTFOrders.Rows.Count & If(Action = "Clear", " UTF order(s) ungrouped.", " UTF order(s) grouped into " & orderIDs.Count & " order(s).")
             Return True
         End Function
 
-        Public Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal arg0 As String, ByVal qUTFTrnID As String) Implements IRadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID
+        Public Sub UpdateFoUTFPositionTrnStatusByTrnID(ByVal Status As String, ByVal qUTFTrnID As String) Implements IRadarUTFService.UpdateFoUTFPositionTrnStatusByTrnID
             ' The order's status, kept in its Uploaded column (C cancelled, A approved, R rejected).
             Dim orders As DataTable = Table("FoUTFPositionTrn")
             SyncLock orders
                 If Not orders.Columns.Contains("qUTFTrnID") Then Return
                 If Not orders.Columns.Contains("Uploaded") Then orders.Columns.Add("Uploaded", GetType(String))
                 For Each order As DataRow In orders.Select().Where(Function(r) Same(r("qUTFTrnID"), qUTFTrnID))
-                    order("Uploaded") = arg0
+                    order("Uploaded") = Status
                 Next
                 orders.AcceptChanges()
             End SyncLock
@@ -861,8 +861,8 @@ Namespace Services
         End Function
 
         ''' <summary>The group moves on to the new process date, its sequence starting again at the one given.</summary>
-        Public Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal arg1 As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date) Implements IRadarUTFService.UpdateUTFProcessGrpData
-            Upsert("BoUTFProcessGrpSdf", 1, "qUTFProcessGrpID", UTFProcessGrp, "ProcessDate", bizdate, "CurSeq", arg1)
+        Public Sub UpdateUTFProcessGrpData(ByVal UTFProcessGrp As String, ByVal CurSeq As Integer, ByVal bizdate As Date, ByVal ProcessDate As Date) Implements IRadarUTFService.UpdateUTFProcessGrpData
+            Upsert("BoUTFProcessGrpSdf", 1, "qUTFProcessGrpID", UTFProcessGrp, "ProcessDate", bizdate, "CurSeq", CurSeq)
         End Sub
 
         Public Function UploadCRCNToOP(ByVal DT As DsProUTFFo.pGetCrCnSumbyValueDateDataTable, ByRef ErrMsg As String) As Boolean Implements IRadarUTFService.UploadCRCNToOP
