@@ -40,7 +40,7 @@ Namespace RS_SDFAccounting
         <OperationContract()>
         Function GetGLChart() As dsSDFAccounting.BoAAAGLChartSdfDataTable
         <OperationContract()>
-        Function GetGLChartByGLMapCode(ByVal arg0 As String) As dsSDFAccounting.BoAAAGLChartSdfDataTable
+        Function GetGLChartByGLMapCode(ByVal GLMapCode As String) As dsSDFAccounting.BoAAAGLChartSdfDataTable
         <OperationContract()>
         Function GetGLChartForMJ(ByVal FundCode As String, ByVal Currency As String) As dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable
         <OperationContract()>

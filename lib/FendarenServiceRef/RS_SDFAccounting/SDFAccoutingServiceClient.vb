@@ -80,8 +80,8 @@ Namespace RS_SDFAccounting
             Return Channel.GetGLChart()
         End Function
 
-        Public Function GetGLChartByGLMapCode(ByVal arg0 As String) As dsSDFAccounting.BoAAAGLChartSdfDataTable Implements ISDFAccoutingService.GetGLChartByGLMapCode
-            Return Channel.GetGLChartByGLMapCode(arg0)
+        Public Function GetGLChartByGLMapCode(ByVal GLMapCode As String) As dsSDFAccounting.BoAAAGLChartSdfDataTable Implements ISDFAccoutingService.GetGLChartByGLMapCode
+            Return Channel.GetGLChartByGLMapCode(GLMapCode)
         End Function
 
         Public Function GetGLChartForMJ(ByVal FundCode As String, ByVal Currency As String) As dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable Implements ISDFAccoutingService.GetGLChartForMJ

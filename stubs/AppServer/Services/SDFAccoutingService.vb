@@ -91,9 +91,9 @@ Namespace Services
             Return Filtered(New dsSDFAccounting.BoAAAGLChartSdfDataTable)
         End Function
 
-        Public Function GetGLChartByGLMapCode(ByVal arg0 As String) As dsSDFAccounting.BoAAAGLChartSdfDataTable Implements ISDFAccoutingService.GetGLChartByGLMapCode
+        Public Function GetGLChartByGLMapCode(ByVal GLMapCode As String) As dsSDFAccounting.BoAAAGLChartSdfDataTable Implements ISDFAccoutingService.GetGLChartByGLMapCode
             ' The GL codes built on the map code (the map library's code and the product's, as the GL code screen builds them).
-            Return ListRows(New dsSDFAccounting.BoAAAGLChartSdfDataTable, "qGLCode", arg0 & "%")
+            Return ListRows(New dsSDFAccounting.BoAAAGLChartSdfDataTable, "qGLCode", GLMapCode & "%")
         End Function
 
         Public Function GetGLChartForMJ(ByVal FundCode As String, ByVal Currency As String) As dsSDFAccounting.pBoAAAGLChartSdfSelectForMJDataTable Implements ISDFAccoutingService.GetGLChartForMJ
