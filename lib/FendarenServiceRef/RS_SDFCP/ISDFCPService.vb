@@ -18,7 +18,7 @@ Namespace RS_SDFCP
         <OperationContract()>
         Function ChangeAgentProcessByFund(ByVal dtFund As Global.FendarenServiceRef.RS_SDFTran.dsSDFTran.spGetFundListByPrincipalNTypeDataTable, ByVal AgentTo As String, ByVal EffectiveDate As Date, ByVal TransferAsset As Boolean) As Boolean
         <OperationContract()>
-        Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal arg1 As String) As Boolean
+        Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal ComAssetClass As String) As Boolean
         <OperationContract()>
         Sub CreateAgentPair(ByVal EffectiveDate As Date, ByVal AgentCommCat As String)
         <OperationContract()>
@@ -94,7 +94,7 @@ Namespace RS_SDFCP
         <OperationContract()>
         Function GetAgentProductByAgent(ByVal Code As String) As DsProAgyBo._AgentAssetClassSdfDataTable
         <OperationContract()>
-        Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable
+        Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable
         <OperationContract()>
         Function GetAgentTransaction(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable
         <OperationContract()>
@@ -102,7 +102,7 @@ Namespace RS_SDFCP
         <OperationContract()>
         Function GetAgentTransactionDetailsTrailer(ByVal qEventTrxID As String) As DsProAgyBo.sp_GetAgentListing_TranDetails_TrailerDataTable
         <OperationContract()>
-        Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable
+        Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable
         <OperationContract()>
         Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable
         <OperationContract()>
@@ -112,7 +112,7 @@ Namespace RS_SDFCP
         <OperationContract()>
         Function GetCommChartByPrimaryKey(ByVal AgentComCat As String, ByVal EffectiveDate As Date, ByVal Rank As String, ByVal CommAssetClass As String) As DsProAgyBo._AgentCommChartSdfDataTable
         <OperationContract()>
-        Function GetCounterPartyBy2Type(ByVal arg0 As Short, ByVal arg1 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable
+        Function GetCounterPartyBy2Type(ByVal CPType1 As Short, ByVal CPType2 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable
         <OperationContract()>
         Function GetCounterPartyByCPCode(ByVal CPCode As String) As dsSDFCP.aaAAACounterPartySdfDataTable
         <OperationContract()>
@@ -142,7 +142,7 @@ Namespace RS_SDFCP
         <OperationContract()>
         Function GetIssuerByIssuerCode(ByVal IssuerCode As String) As dsSDFCP.aaAAAIssuerSdfDataTable
         <OperationContract()>
-        Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable
+        Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable
         <OperationContract()>
         Function GetMasterAgentHst(ByVal HistoryDate As Date, ByVal AgentCode As String, ByVal SubAgentCode As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterHstDataTable
         <OperationContract()>

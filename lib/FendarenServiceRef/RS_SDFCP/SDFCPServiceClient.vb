@@ -36,8 +36,8 @@ Namespace RS_SDFCP
             Return Channel.ChangeAgentProcessByFund(dtFund, AgentTo, EffectiveDate, TransferAsset)
         End Function
 
-        Public Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
-            Return Channel.CheckComplianceAgentProduct(AgentCode, arg1)
+        Public Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal ComAssetClass As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
+            Return Channel.CheckComplianceAgentProduct(AgentCode, ComAssetClass)
         End Function
 
         Public Sub CreateAgentPair(ByVal EffectiveDate As Date, ByVal AgentCommCat As String) Implements ISDFCPService.CreateAgentPair
@@ -188,8 +188,8 @@ Namespace RS_SDFCP
             Return Channel.GetAgentProductByAgent(Code)
         End Function
 
-        Public Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentTrailereHst
-            Return Channel.GetAgentTrailereHst(dt3mthCloseDate, CloseDate, qAgentCode, arg3)
+        Public Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable Implements ISDFCPService.GetAgentTrailereHst
+            Return Channel.GetAgentTrailereHst(dt3mthCloseDate, CloseDate, qAgentCode, CommAssetClass)
         End Function
 
         Public Function GetAgentTransaction(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentTransaction
@@ -204,8 +204,8 @@ Namespace RS_SDFCP
             Return Channel.GetAgentTransactionDetailsTrailer(qEventTrxID)
         End Function
 
-        Public Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentWrapFee
-            Return Channel.GetAgentWrapFee(dt3mthCloseDate, CloseDate, qAgentCode, arg3)
+        Public Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable Implements ISDFCPService.GetAgentWrapFee
+            Return Channel.GetAgentWrapFee(dt3mthCloseDate, CloseDate, qAgentCode, CommAssetClass)
         End Function
 
         Public Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetAllProcessSequecebyRootScript
@@ -224,8 +224,8 @@ Namespace RS_SDFCP
             Return Channel.GetCommChartByPrimaryKey(AgentComCat, EffectiveDate, Rank, CommAssetClass)
         End Function
 
-        Public Function GetCounterPartyBy2Type(ByVal arg0 As Short, ByVal arg1 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyBy2Type
-            Return Channel.GetCounterPartyBy2Type(arg0, arg1)
+        Public Function GetCounterPartyBy2Type(ByVal CPType1 As Short, ByVal CPType2 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyBy2Type
+            Return Channel.GetCounterPartyBy2Type(CPType1, CPType2)
         End Function
 
         Public Function GetCounterPartyByCPCode(ByVal CPCode As String) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCPCode
@@ -284,8 +284,8 @@ Namespace RS_SDFCP
             Return Channel.GetIssuerByIssuerCode(IssuerCode)
         End Function
 
-        Public Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetLodgement
-            Return Channel.GetLodgement(dt3mthCloseDate, CloseDate, qAgentCode, arg3)
+        Public Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable Implements ISDFCPService.GetLodgement
+            Return Channel.GetLodgement(dt3mthCloseDate, CloseDate, qAgentCode, CommAssetClass)
         End Function
 
         Public Function GetMasterAgentHst(ByVal HistoryDate As Date, ByVal AgentCode As String, ByVal SubAgentCode As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterHstDataTable Implements ISDFCPService.GetMasterAgentHst

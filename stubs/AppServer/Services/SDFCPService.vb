@@ -71,10 +71,10 @@ Namespace Services
             Return True
         End Function
 
-        Public Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal arg1 As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
-            ' The agent may deal in the asset class (arg1, e.g. BND) where it holds that class as a product (a _AgentAssetClassSdf
+        Public Function CheckComplianceAgentProduct(ByVal AgentCode As String, ByVal ComAssetClass As String) As Boolean Implements ISDFCPService.CheckComplianceAgentProduct
+            ' The agent may deal in the asset class (ComAssetClass, e.g. BND) where it holds that class as a product (a _AgentAssetClassSdf
             ' row), as Agent Maintenance shows it eligible (GetAgentAssetClassByAgentView).
-            Return StoreRows("_AgentAssetClassSdf", "qAgentCode", If(AgentCode, ""), "qComAssetClass", If(arg1, "")).Rows.Count > 0
+            Return StoreRows("_AgentAssetClassSdf", "qAgentCode", If(AgentCode, ""), "qComAssetClass", If(ComAssetClass, "")).Rows.Count > 0
         End Function
 
         Public Sub CreateAgentPair(ByVal EffectiveDate As Date, ByVal AgentCommCat As String) Implements ISDFCPService.CreateAgentPair
@@ -257,9 +257,9 @@ Namespace Services
             Return Filtered(New DsProAgyBo._AgentAssetClassSdfDataTable, "qAgentCode", Code)
         End Function
 
-        Public Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentTrailereHst
+        Public Function GetAgentTrailereHst(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable Implements ISDFCPService.GetAgentTrailereHst
             ' The agent's trailer fees (commission asset class TRF) of the close dates from the first date to the second.
-            Return FilteredBetween(Table("GetAgentTrailereHst").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", arg3)
+            Return FilteredBetween(Table("GetAgentTrailereHst").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", CommAssetClass)
         End Function
 
         Public Function GetAgentTransaction(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String) As DataTable Implements ISDFCPService.GetAgentTransaction
@@ -275,9 +275,9 @@ Namespace Services
             Return Filtered(New DsProAgyBo.sp_GetAgentListing_TranDetails_TrailerDataTable, "qEventTrxID", qEventTrxID)
         End Function
 
-        Public Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetAgentWrapFee
+        Public Function GetAgentWrapFee(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable Implements ISDFCPService.GetAgentWrapFee
             ' The agent's wrap (WRF) or management (MNG) fees of the close dates from the first date to the second.
-            Return FilteredBetween(Table("GetAgentWrapFee").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", arg3)
+            Return FilteredBetween(Table("GetAgentWrapFee").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", CommAssetClass)
         End Function
 
         Public Function GetAllProcessSequecebyRootScript(ByVal ProcessTypeID As String) As DsProAgyBo._AgencyProcessSequenceSdfDataTable Implements ISDFCPService.GetAllProcessSequecebyRootScript
@@ -297,8 +297,8 @@ Namespace Services
         End Function
 
         ''' <summary>The counterparties of either type given (brokers and banks: 1 and 3).</summary>
-        Public Function GetCounterPartyBy2Type(ByVal arg0 As Short, ByVal arg1 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyBy2Type
-            Return RowsWhere(New dsSDFCP.aaAAACounterPartySdfDataTable, Function(r) Same(r("qCPType"), CInt(arg0)) OrElse Same(r("qCPType"), CInt(arg1)))
+        Public Function GetCounterPartyBy2Type(ByVal CPType1 As Short, ByVal CPType2 As Short) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyBy2Type
+            Return RowsWhere(New dsSDFCP.aaAAACounterPartySdfDataTable, Function(r) Same(r("qCPType"), CInt(CPType1)) OrElse Same(r("qCPType"), CInt(CPType2)))
         End Function
 
         Public Function GetCounterPartyByCPCode(ByVal CPCode As String) As dsSDFCP.aaAAACounterPartySdfDataTable Implements ISDFCPService.GetCounterPartyByCPCode
@@ -376,9 +376,9 @@ Namespace Services
             Return Filtered(New dsSDFCP.aaAAAIssuerSdfDataTable, "qIssuerCode", IssuerCode)
         End Function
 
-        Public Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal arg3 As String) As DataTable Implements ISDFCPService.GetLodgement
+        Public Function GetLodgement(ByVal dt3mthCloseDate As Date, ByVal CloseDate As Date, ByVal qAgentCode As String, ByVal CommAssetClass As String) As DataTable Implements ISDFCPService.GetLodgement
             ' The agent's lodgement commissions (LOD) of the close dates from the first date to the second.
-            Return FilteredBetween(Table("GetLodgement").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", arg3)
+            Return FilteredBetween(Table("GetLodgement").Clone(), "CloseDate", dt3mthCloseDate, CloseDate, "qAgentCode", qAgentCode, "qCommAssetClass", CommAssetClass)
         End Function
 
         Public Function GetMasterAgentHst(ByVal HistoryDate As Date, ByVal AgentCode As String, ByVal SubAgentCode As String, ByVal CommAssetClass As String, ByVal FundCommCat As String) As DsProAgyBo._AgentMasterHstDataTable Implements ISDFCPService.GetMasterAgentHst
