@@ -32,7 +32,7 @@ Namespace RS_SDFGeneral
         <OperationContract()>
         Function GetaaAAAManagerSdf() As dsSDFGeneral.aaAAAMngSdfDataTable
         <OperationContract()>
-        Function GetaaAAAManagerSdfByIntExt(ByVal arg0 As Integer) As dsSDFGeneral.aaAAAMngSdfDataTable
+        Function GetaaAAAManagerSdfByIntExt(ByVal InternalExternal As Integer) As dsSDFGeneral.aaAAAMngSdfDataTable
         <OperationContract()>
         Function GetaaAAAMngExtMapCashCPPdf() As dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable
         <OperationContract()>
@@ -44,15 +44,15 @@ Namespace RS_SDFGeneral
         <OperationContract()>
         Function GetDataByStockcodeProductTypeCPcode(ByVal StockCode As String, ByVal ProductType As String, ByVal CPCode As String) As dsSDFGeneral.FoAAAQuotationTrnDataTable
         <OperationContract()>
-        Function GetEmailSetting(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable
+        Function GetEmailSetting(ByVal EmailID As String) As dsSDFGeneral._EmailSettingDataTable
         <OperationContract()>
-        Function GetEmailSettingbyID(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable
+        Function GetEmailSettingbyID(ByVal EmailID As String) As dsSDFGeneral._EmailSettingDataTable
         <OperationContract()>
         Function GetFileUploadOptionSdf() As dsSDFGeneral.aaAAAFileUploadOptionSdfDataTable
         <OperationContract()>
         Function GetFundRptAttributeByAttribute(ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable
         <OperationContract()>
-        Function GetReportAttributeByRptAttGrpNAttribute(ByVal arg0 As String, ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable
+        Function GetReportAttributeByRptAttGrpNAttribute(ByVal RptAttGrp As String, ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable
         <OperationContract()>
         Function GetReportAttributeByStockCode(ByVal StockCode As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable
         <OperationContract()>

@@ -64,8 +64,8 @@ Namespace RS_SDFGeneral
             Return Channel.GetaaAAAManagerSdf()
         End Function
 
-        Public Function GetaaAAAManagerSdfByIntExt(ByVal arg0 As Integer) As dsSDFGeneral.aaAAAMngSdfDataTable Implements ISDFGeneralService.GetaaAAAManagerSdfByIntExt
-            Return Channel.GetaaAAAManagerSdfByIntExt(arg0)
+        Public Function GetaaAAAManagerSdfByIntExt(ByVal InternalExternal As Integer) As dsSDFGeneral.aaAAAMngSdfDataTable Implements ISDFGeneralService.GetaaAAAManagerSdfByIntExt
+            Return Channel.GetaaAAAManagerSdfByIntExt(InternalExternal)
         End Function
 
         Public Function GetaaAAAMngExtMapCashCPPdf() As dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable Implements ISDFGeneralService.GetaaAAAMngExtMapCashCPPdf
@@ -88,12 +88,12 @@ Namespace RS_SDFGeneral
             Return Channel.GetDataByStockcodeProductTypeCPcode(StockCode, ProductType, CPCode)
         End Function
 
-        Public Function GetEmailSetting(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSetting
-            Return Channel.GetEmailSetting(arg0)
+        Public Function GetEmailSetting(ByVal EmailID As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSetting
+            Return Channel.GetEmailSetting(EmailID)
         End Function
 
-        Public Function GetEmailSettingbyID(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSettingbyID
-            Return Channel.GetEmailSettingbyID(arg0)
+        Public Function GetEmailSettingbyID(ByVal EmailID As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSettingbyID
+            Return Channel.GetEmailSettingbyID(EmailID)
         End Function
 
         Public Function GetFileUploadOptionSdf() As dsSDFGeneral.aaAAAFileUploadOptionSdfDataTable Implements ISDFGeneralService.GetFileUploadOptionSdf
@@ -104,8 +104,8 @@ Namespace RS_SDFGeneral
             Return Channel.GetFundRptAttributeByAttribute(ReportAttribute)
         End Function
 
-        Public Function GetReportAttributeByRptAttGrpNAttribute(ByVal arg0 As String, ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByRptAttGrpNAttribute
-            Return Channel.GetReportAttributeByRptAttGrpNAttribute(arg0, ReportAttribute)
+        Public Function GetReportAttributeByRptAttGrpNAttribute(ByVal RptAttGrp As String, ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByRptAttGrpNAttribute
+            Return Channel.GetReportAttributeByRptAttGrpNAttribute(RptAttGrp, ReportAttribute)
         End Function
 
         Public Function GetReportAttributeByStockCode(ByVal StockCode As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByStockCode

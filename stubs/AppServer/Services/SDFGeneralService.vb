@@ -60,10 +60,10 @@ Namespace Services
             Return Filtered(New dsSDFGeneral.aaAAAMngSdfDataTable)
         End Function
 
-        Public Function GetaaAAAManagerSdfByIntExt(ByVal arg0 As Integer) As dsSDFGeneral.aaAAAMngSdfDataTable Implements ISDFGeneralService.GetaaAAAManagerSdfByIntExt
+        Public Function GetaaAAAManagerSdfByIntExt(ByVal InternalExternal As Integer) As dsSDFGeneral.aaAAAMngSdfDataTable Implements ISDFGeneralService.GetaaAAAManagerSdfByIntExt
             ' 0: the internal managers (InternalExternal 0); otherwise the external ones (both callers, the
             ' external transaction processing and the underlying upload, list external managers).
-            Return RowsWhere(New dsSDFGeneral.aaAAAMngSdfDataTable, Function(r) r.Table.Columns.Contains("InternalExternal") AndAlso Not IsDBNull(r("InternalExternal")) AndAlso (CInt(r("InternalExternal")) = 0) = (arg0 = 0))
+            Return RowsWhere(New dsSDFGeneral.aaAAAMngSdfDataTable, Function(r) r.Table.Columns.Contains("InternalExternal") AndAlso Not IsDBNull(r("InternalExternal")) AndAlso (CInt(r("InternalExternal")) = 0) = (InternalExternal = 0))
         End Function
 
         Public Function GetaaAAAMngExtMapCashCPPdf() As dsSDFGeneral.aaAAAMngExtMapCashCPPdfDataTable Implements ISDFGeneralService.GetaaAAAMngExtMapCashCPPdf
@@ -86,12 +86,12 @@ Namespace Services
             Return Filtered(New dsSDFGeneral.FoAAAQuotationTrnDataTable, "qStockCode", AllOr(StockCode), "qProductType", AllOr(ProductType), "qCPCode", AllOr(CPCode))
         End Function
 
-        Public Function GetEmailSetting(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSetting
-            Return Rows(New dsSDFGeneral._EmailSettingDataTable, "qEmailID", arg0)
+        Public Function GetEmailSetting(ByVal EmailID As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSetting
+            Return Rows(New dsSDFGeneral._EmailSettingDataTable, "qEmailID", EmailID)
         End Function
 
-        Public Function GetEmailSettingbyID(ByVal arg0 As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSettingbyID
-            Return Rows(New dsSDFGeneral._EmailSettingDataTable, "qEmailID", arg0)
+        Public Function GetEmailSettingbyID(ByVal EmailID As String) As dsSDFGeneral._EmailSettingDataTable Implements ISDFGeneralService.GetEmailSettingbyID
+            Return Rows(New dsSDFGeneral._EmailSettingDataTable, "qEmailID", EmailID)
         End Function
 
         Public Function GetFileUploadOptionSdf() As dsSDFGeneral.aaAAAFileUploadOptionSdfDataTable Implements ISDFGeneralService.GetFileUploadOptionSdf
@@ -102,8 +102,8 @@ Namespace Services
             Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable, "qRptAttGrp", "FUND", "Attribute", ReportAttribute)
         End Function
 
-        Public Function GetReportAttributeByRptAttGrpNAttribute(ByVal arg0 As String, ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByRptAttGrpNAttribute
-            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable, "qRptAttGrp", arg0, "Attribute", ReportAttribute)
+        Public Function GetReportAttributeByRptAttGrpNAttribute(ByVal RptAttGrp As String, ByVal ReportAttribute As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByRptAttGrpNAttribute
+            Return Filtered(New dsClReportWizard.aaAAARptAttributeSdfDataTable, "qRptAttGrp", RptAttGrp, "Attribute", ReportAttribute)
         End Function
 
         Public Function GetReportAttributeByStockCode(ByVal StockCode As String) As dsClReportWizard.aaAAARptAttributeSdfDataTable Implements ISDFGeneralService.GetReportAttributeByStockCode
