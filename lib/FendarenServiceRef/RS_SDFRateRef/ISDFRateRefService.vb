@@ -28,11 +28,11 @@ Namespace RS_SDFRateRef
         <OperationContract()>
         Function GetIndexSDF() As dsSDFRateRef.BoAAAIndexSdfDataTable
         <OperationContract()>
-        Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal arg2 As Integer) As Double
+        Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal PriceSource As Integer) As Double
         <OperationContract()>
-        Function GetLastUploadIndexDate(ByVal arg0 As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable
+        Function GetLastUploadIndexDate(ByVal AsAtDate As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable
         <OperationContract()>
-        Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal arg4 As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable
+        Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal IndexOrRate As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable
         <OperationContract()>
         Function GetPriceByDate(ByVal StartDate As Date) As dsSDFRateRef.aaAAAPriceSdfDataTable
         <OperationContract()>
@@ -54,7 +54,7 @@ Namespace RS_SDFRateRef
         <OperationContract()>
         Sub UpdateCurrencyRateSdf(ByVal DT As dsSDFRateRef.aaAAACurrencyRateSdfDataTable)
         <OperationContract()>
-        Sub UpdateIndicesOrRate(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable, ByVal arg1 As String)
+        Sub UpdateIndicesOrRate(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable, ByVal IndexOrRate As String)
         <OperationContract()>
         Sub UpdatePriceSDF(ByVal DTPrice As dsSDFRateRef.aaAAAPriceSdfDataTable)
         <OperationContract()>

@@ -56,16 +56,16 @@ Namespace RS_SDFRateRef
             Return Channel.GetIndexSDF()
         End Function
 
-        Public Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal arg2 As Integer) As Double Implements ISDFRateRefService.GetLastAvailableExchgRateByCurrPriceSource
-            Return Channel.GetLastAvailableExchgRateByCurrPriceSource(SettCurr, PayCurr, arg2)
+        Public Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal PriceSource As Integer) As Double Implements ISDFRateRefService.GetLastAvailableExchgRateByCurrPriceSource
+            Return Channel.GetLastAvailableExchgRateByCurrPriceSource(SettCurr, PayCurr, PriceSource)
         End Function
 
-        Public Function GetLastUploadIndexDate(ByVal arg0 As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable Implements ISDFRateRefService.GetLastUploadIndexDate
-            Return Channel.GetLastUploadIndexDate(arg0)
+        Public Function GetLastUploadIndexDate(ByVal AsAtDate As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable Implements ISDFRateRefService.GetLastUploadIndexDate
+            Return Channel.GetLastUploadIndexDate(AsAtDate)
         End Function
 
-        Public Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal arg4 As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable Implements ISDFRateRefService.GetPivotIndexData
-            Return Channel.GetPivotIndexData(StartDate, EndDate, BMList, ColumnFilter, arg4)
+        Public Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal IndexOrRate As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable Implements ISDFRateRefService.GetPivotIndexData
+            Return Channel.GetPivotIndexData(StartDate, EndDate, BMList, ColumnFilter, IndexOrRate)
         End Function
 
         Public Function GetPriceByDate(ByVal StartDate As Date) As dsSDFRateRef.aaAAAPriceSdfDataTable Implements ISDFRateRefService.GetPriceByDate
@@ -108,8 +108,8 @@ Namespace RS_SDFRateRef
             Channel.UpdateCurrencyRateSdf(DT)
         End Sub
 
-        Public Sub UpdateIndicesOrRate(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable, ByVal arg1 As String) Implements ISDFRateRefService.UpdateIndicesOrRate
-            Channel.UpdateIndicesOrRate(DT, arg1)
+        Public Sub UpdateIndicesOrRate(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable, ByVal IndexOrRate As String) Implements ISDFRateRefService.UpdateIndicesOrRate
+            Channel.UpdateIndicesOrRate(DT, IndexOrRate)
         End Sub
 
         Public Sub UpdatePriceSDF(ByVal DTPrice As dsSDFRateRef.aaAAAPriceSdfDataTable) Implements ISDFRateRefService.UpdatePriceSDF

@@ -58,13 +58,13 @@ Namespace Services
             Return Filtered(New dsSDFRateRef.BoAAAIndexSdfDataTable)
         End Function
 
-        Public Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal arg2 As Integer) As Double Implements ISDFRateRefService.GetLastAvailableExchgRateByCurrPriceSource
+        Public Function GetLastAvailableExchgRateByCurrPriceSource(ByVal SettCurr As String, ByVal PayCurr As String, ByVal PriceSource As Integer) As Double Implements ISDFRateRefService.GetLastAvailableExchgRateByCurrPriceSource
             ' The last stored rate of the settlement currency in the payment currency (ExchangeRate); 0 where none is
             ' stored (the screen then takes 1). As GetExchgRateByFundStock, it does not tell the FX sources apart.
             Return ExchangeRate(SettCurr, PayCurr, Date.MaxValue)
         End Function
 
-        Public Function GetLastUploadIndexDate(ByVal arg0 As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable Implements ISDFRateRefService.GetLastUploadIndexDate
+        Public Function GetLastUploadIndexDate(ByVal AsAtDate As Date) As dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable Implements ISDFRateRefService.GetLastUploadIndexDate
             ' Each benchmark's last date, up to the date given, with a value among the index and rate values
             ' stored (one row a date, one column a benchmark, as UpdateIndicesOrRate stores them).
             Dim result As New dsSDFRateRef.pBoAAAIndexTrnGetLastUploadDateDataTable
@@ -72,13 +72,13 @@ Namespace Services
             If Not values.Columns.Contains("Dates") Then Return result
             For Each column As DataColumn In values.Columns
                 If {"Dates", "ValueDate", "Description"}.Contains(column.ColumnName) Then Continue For
-                Dim dates = values.Rows.Cast(Of DataRow).Where(Function(r) Not IsDBNull(r(column)) AndAlso Text(r(column)) <> "" AndAlso Not IsDBNull(r("Dates"))).Select(Function(r) CDate(ToType(r("Dates"), GetType(Date)))).Where(Function(d) d <= arg0).ToList()
+                Dim dates = values.Rows.Cast(Of DataRow).Where(Function(r) Not IsDBNull(r(column)) AndAlso Text(r(column)) <> "" AndAlso Not IsDBNull(r("Dates"))).Select(Function(r) CDate(ToType(r("Dates"), GetType(Date)))).Where(Function(d) d <= AsAtDate).ToList()
                 If dates.Count > 0 Then result.Rows.Add(column.ColumnName, dates.Max())
             Next
             Return result
         End Function
 
-        Public Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal arg4 As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable Implements ISDFRateRefService.GetPivotIndexData
+        Public Function GetPivotIndexData(ByVal StartDate As Date, ByVal EndDate As Date, ByVal BMList As String, ByVal ColumnFilter As String, ByVal IndexOrRate As String) As dsSDFRateRef.spGetPivotBenchmarkDataDataTable Implements ISDFRateRefService.GetPivotIndexData
             ' The values stored of the benchmarks asked (BMList "A|B"), one row a date from StartDate to EndDate.
             Dim result As New dsSDFRateRef.spGetPivotBenchmarkDataDataTable
             result.Columns.Add("Dates", GetType(Date))
@@ -146,7 +146,7 @@ Namespace Services
             Save(DT)
         End Sub
 
-        Public Sub UpdateIndicesOrRate(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable, ByVal arg1 As String) Implements ISDFRateRefService.UpdateIndicesOrRate
+        Public Sub UpdateIndicesOrRate(ByVal DT As dsSDFRateRef.spGetPivotBenchmarkDataDataTable, ByVal IndexOrRate As String) Implements ISDFRateRefService.UpdateIndicesOrRate
             Save(DT)
         End Sub
 
