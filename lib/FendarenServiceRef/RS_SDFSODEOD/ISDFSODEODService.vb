@@ -10,7 +10,7 @@ Namespace RS_SDFSODEOD
         <OperationContract()>
         Function CheckEODFlag(ByVal Cycle As Integer, ByRef ErrDesc As String) As Boolean
         <OperationContract()>
-        Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal arg2 As String) As DsProGenUp.sp_BoNAVCheckDataTable
+        Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal FundCode As String) As DsProGenUp.sp_BoNAVCheckDataTable
         <OperationContract()>
         Function CheckPendingSettlement(ByVal PayDate As Date, ByVal g_CurrentCompanyID As String) As DsProGenBo.sp_CheckPendingSettlementDataTable
         <OperationContract()>
@@ -42,7 +42,7 @@ Namespace RS_SDFSODEOD
         <OperationContract()>
         Function GetScriptByCycleNRootID(ByVal Cycle As Integer, ByVal EOD As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable
         <OperationContract()>
-        Function GetScriptByRootID(ByVal arg0 As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable
+        Function GetScriptByRootID(ByVal RootScriptID As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable
         <OperationContract()>
         Function GetSODEODProcessTypeDesc(ByVal ProcessTypeID As String) As dsSDFSODEOD.BoAAASODEODProcessTypeSdfDataTable
         <OperationContract()>

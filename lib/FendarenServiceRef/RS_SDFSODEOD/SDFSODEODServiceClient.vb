@@ -20,8 +20,8 @@ Namespace RS_SDFSODEOD
             Return Channel.CheckEODFlag(Cycle, ErrDesc)
         End Function
 
-        Public Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal arg2 As String) As DsProGenUp.sp_BoNAVCheckDataTable Implements ISDFSODEODService.CheckNAV
-            Return Channel.CheckNAV(DateEditValDate, LstValDate, arg2)
+        Public Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal FundCode As String) As DsProGenUp.sp_BoNAVCheckDataTable Implements ISDFSODEODService.CheckNAV
+            Return Channel.CheckNAV(DateEditValDate, LstValDate, FundCode)
         End Function
 
         Public Function CheckPendingSettlement(ByVal PayDate As Date, ByVal g_CurrentCompanyID As String) As DsProGenBo.sp_CheckPendingSettlementDataTable Implements ISDFSODEODService.CheckPendingSettlement
@@ -84,8 +84,8 @@ Namespace RS_SDFSODEOD
             Return Channel.GetScriptByCycleNRootID(Cycle, EOD)
         End Function
 
-        Public Function GetScriptByRootID(ByVal arg0 As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetScriptByRootID
-            Return Channel.GetScriptByRootID(arg0)
+        Public Function GetScriptByRootID(ByVal RootScriptID As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetScriptByRootID
+            Return Channel.GetScriptByRootID(RootScriptID)
         End Function
 
         Public Function GetSODEODProcessTypeDesc(ByVal ProcessTypeID As String) As dsSDFSODEOD.BoAAASODEODProcessTypeSdfDataTable Implements ISDFSODEODService.GetSODEODProcessTypeDesc

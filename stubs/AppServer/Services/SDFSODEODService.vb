@@ -16,10 +16,10 @@ Namespace Services
             Return True
         End Function
 
-        Public Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal arg2 As String) As DsProGenUp.sp_BoNAVCheckDataTable Implements ISDFSODEODService.CheckNAV
+        Public Function CheckNAV(ByVal DateEditValDate As Date, ByVal LstValDate As Date, ByVal FundCode As String) As DsProGenUp.sp_BoNAVCheckDataTable Implements ISDFSODEODService.CheckNAV
             ' Plain stand-in for the dates: checking the funds' NAVs of the two dates against each other is the
             ' server's own processing; the stored check rows of the funds asked ("%%" any) are answered.
-            Return Filtered(New DsProGenUp.sp_BoNAVCheckDataTable, "qFundCode", arg2)
+            Return Filtered(New DsProGenUp.sp_BoNAVCheckDataTable, "qFundCode", FundCode)
         End Function
 
         Public Function CheckPendingSettlement(ByVal PayDate As Date, ByVal g_CurrentCompanyID As String) As DsProGenBo.sp_CheckPendingSettlementDataTable Implements ISDFSODEODService.CheckPendingSettlement
@@ -139,8 +139,8 @@ Namespace Services
             Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable, "qCycle", Cycle)
         End Function
 
-        Public Function GetScriptByRootID(ByVal arg0 As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetScriptByRootID
-            Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable, "RootScriptID", arg0)
+        Public Function GetScriptByRootID(ByVal RootScriptID As String) As dsSDFSODEOD.BoAAASODEODSdfDataTable Implements ISDFSODEODService.GetScriptByRootID
+            Return Filtered(New dsSDFSODEOD.BoAAASODEODSdfDataTable, "RootScriptID", RootScriptID)
         End Function
 
         Public Function GetSODEODProcessTypeDesc(ByVal ProcessTypeID As String) As dsSDFSODEOD.BoAAASODEODProcessTypeSdfDataTable Implements ISDFSODEODService.GetSODEODProcessTypeDesc
