@@ -38,9 +38,9 @@ Namespace RS_SDFSystem
         <OperationContract()>
         Function GetProductTypeLookUp(ByVal ProductType As String, ByVal Top As String) As dsSDFSystem.paaAAAProductTypeSdfLookUpDataTable
         <OperationContract()>
-        Function GetTranCodeByProductType(ByVal arg0 As String) As dsSDFSystem.aaAAATransactionSdfDataTable
+        Function GetTranCodeByProductType(ByVal ProductType As String) As dsSDFSystem.aaAAATransactionSdfDataTable
         <OperationContract()>
-        Function GetTransactionCodeDetail(ByVal arg0 As String, ByVal TranCode As String) As DataTable
+        Function GetTransactionCodeDetail(ByVal ProductType As String, ByVal TranCode As String) As DataTable
         <OperationContract()>
         Sub UpdateaaAAANotification(ByVal dtNotification As dsSDFSystem.aaAAANotificationDataTable)
         <OperationContract()>

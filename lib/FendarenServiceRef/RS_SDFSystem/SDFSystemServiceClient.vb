@@ -76,12 +76,12 @@ Namespace RS_SDFSystem
             Return Channel.GetProductTypeLookUp(ProductType, Top)
         End Function
 
-        Public Function GetTranCodeByProductType(ByVal arg0 As String) As dsSDFSystem.aaAAATransactionSdfDataTable Implements ISDFSystemService.GetTranCodeByProductType
-            Return Channel.GetTranCodeByProductType(arg0)
+        Public Function GetTranCodeByProductType(ByVal ProductType As String) As dsSDFSystem.aaAAATransactionSdfDataTable Implements ISDFSystemService.GetTranCodeByProductType
+            Return Channel.GetTranCodeByProductType(ProductType)
         End Function
 
-        Public Function GetTransactionCodeDetail(ByVal arg0 As String, ByVal TranCode As String) As DataTable Implements ISDFSystemService.GetTransactionCodeDetail
-            Return Channel.GetTransactionCodeDetail(arg0, TranCode)
+        Public Function GetTransactionCodeDetail(ByVal ProductType As String, ByVal TranCode As String) As DataTable Implements ISDFSystemService.GetTransactionCodeDetail
+            Return Channel.GetTransactionCodeDetail(ProductType, TranCode)
         End Function
 
         Public Sub UpdateaaAAANotification(ByVal dtNotification As dsSDFSystem.aaAAANotificationDataTable) Implements ISDFSystemService.UpdateaaAAANotification

@@ -71,13 +71,13 @@ Namespace Services
             Return FilteredFrom("aaAAAProductTypeSdf", New dsSDFSystem.paaAAAProductTypeSdfLookUpDataTable, "qProductType", ProductType)
         End Function
 
-        Public Function GetTranCodeByProductType(ByVal arg0 As String) As dsSDFSystem.aaAAATransactionSdfDataTable Implements ISDFSystemService.GetTranCodeByProductType
-            Return Filtered(New dsSDFSystem.aaAAATransactionSdfDataTable, "qProductType", arg0)
+        Public Function GetTranCodeByProductType(ByVal ProductType As String) As dsSDFSystem.aaAAATransactionSdfDataTable Implements ISDFSystemService.GetTranCodeByProductType
+            Return Filtered(New dsSDFSystem.aaAAATransactionSdfDataTable, "qProductType", ProductType)
         End Function
 
-        Public Function GetTransactionCodeDetail(ByVal arg0 As String, ByVal TranCode As String) As DataTable Implements ISDFSystemService.GetTransactionCodeDetail
+        Public Function GetTransactionCodeDetail(ByVal ProductType As String, ByVal TranCode As String) As DataTable Implements ISDFSystemService.GetTransactionCodeDetail
             ' The transaction code of the product type (aaAAATransactionSdf), with its description.
-            Return Listing("aaAAATransactionSdf", "qProductType", arg0, "qTrnCode", TranCode)
+            Return Listing("aaAAATransactionSdf", "qProductType", ProductType, "qTrnCode", TranCode)
         End Function
 
         Public Sub UpdateaaAAANotification(ByVal dtNotification As dsSDFSystem.aaAAANotificationDataTable) Implements ISDFSystemService.UpdateaaAAANotification
