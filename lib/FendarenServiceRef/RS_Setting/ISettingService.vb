@@ -88,7 +88,7 @@ Namespace RS_Setting
         <OperationContract()>
         Function GetCycleDetails(ByVal qCycle As Integer) As dsClSetting._aaAAACycleSdfDataTable
         <OperationContract()>
-        Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal p7 As Integer = 0, Optional ByVal p8 As Boolean = False)
+        Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal curSequence As Integer = 0, Optional ByVal eodLock As Boolean = False)
         <OperationContract()>
         Sub UpdateAgencyEOMGloablData(ByVal closeDate As Date, ByVal closeSequence As Integer, ByVal dataType As String, ByVal withholdingTaxRate As Decimal, ByVal salesChargeMethod As Integer)
         <OperationContract()>

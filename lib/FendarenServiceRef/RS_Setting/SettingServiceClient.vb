@@ -176,8 +176,8 @@ Namespace RS_Setting
             Return Channel.GetCycleDetails(qCycle)
         End Function
 
-        Public Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal p7 As Integer = 0, Optional ByVal p8 As Boolean = False) Implements ISettingService.UpdateCycleSequence
-            Channel.UpdateCycleSequence(qCycle, description, bizDate, lstBizDate, lstLstBizDate, sequence, p7, p8)
+        Public Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal curSequence As Integer = 0, Optional ByVal eodLock As Boolean = False) Implements ISettingService.UpdateCycleSequence
+            Channel.UpdateCycleSequence(qCycle, description, bizDate, lstBizDate, lstLstBizDate, sequence, curSequence, eodLock)
         End Sub
 
         Public Sub UpdateAgencyEOMGloablData(ByVal closeDate As Date, ByVal closeSequence As Integer, ByVal dataType As String, ByVal withholdingTaxRate As Decimal, ByVal salesChargeMethod As Integer) Implements ISettingService.UpdateAgencyEOMGloablData

@@ -180,9 +180,9 @@ Namespace Services
             Return result
         End Function
 
-        Public Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal p7 As Integer = 0, Optional ByVal p8 As Boolean = False) Implements ISettingService.UpdateCycleSequence
+        Public Sub UpdateCycleSequence(ByVal qCycle As Integer, ByVal description As String, ByVal bizDate As Date, ByVal lstBizDate As Date, ByVal lstLstBizDate As Date, ByVal sequence As String, Optional ByVal curSequence As Integer = 0, Optional ByVal eodLock As Boolean = False) Implements ISettingService.UpdateCycleSequence
             Delete("_aaAAACycleSdf", "qCycle", qCycle)
-            Insert("_aaAAACycleSdf", "qCycle", qCycle, "Description", description, "BoBizDate", bizDate, "BoLstBizDate", lstBizDate, "BoLstLstBizDate", lstLstBizDate, "OptSeq", sequence, "CurSeq", p7, "EODLock", p8)
+            Insert("_aaAAACycleSdf", "qCycle", qCycle, "Description", description, "BoBizDate", bizDate, "BoLstBizDate", lstBizDate, "BoLstLstBizDate", lstLstBizDate, "OptSeq", sequence, "CurSeq", curSequence, "EODLock", eodLock)
         End Sub
 
         Public Sub UpdateAgencyEOMGloablData(ByVal closeDate As Date, ByVal closeSequence As Integer, ByVal dataType As String, ByVal withholdingTaxRate As Decimal, ByVal salesChargeMethod As Integer) Implements ISettingService.UpdateAgencyEOMGloablData
