@@ -22,7 +22,7 @@ Namespace RS_Transaction
         <OperationContract()>
         Sub GenerateCorpEvt(ByVal arg0 As Boolean, ByVal ExDate As Date, ByVal EvtID As String, ByVal Cycle As Integer, ByRef MsgReturn As String, ByVal Curr As String)
         <OperationContract()>
-        Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal arg3 As Integer) As DataTable
+        Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal ResultSet As Integer) As DataTable
         <OperationContract()>
         Function GetAfterCorpEvtList(ByVal StockCode As String, ByVal EntStockCode As String, ByVal OrgCode As String, ByVal ExDate As Date, ByVal d_ExePrice As Double, ByVal Ratio As Decimal, ByVal DivRate As Double, ByVal TEDivRate As Double, ByVal TaxRate As Double, ByVal RoundingDecPoint As Integer, ByVal RoundingOpt As Integer, ByVal HoldBasis As Integer, ByVal LiveMode As Boolean, ByVal OthFeeRate As Double, ByVal d_ReinvestPrice As Double, ByVal ReinvestmentDate As Date, ByVal AccartualDate As Date, ByVal Curr As String, ByVal ByGrossProceed As Integer) As DataTable
         <OperationContract()>
@@ -34,7 +34,7 @@ Namespace RS_Transaction
         <OperationContract()>
         Function GetCLAByParcelID(ByVal ParcelID As String) As String
         <OperationContract()>
-        Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal arg5 As Integer) As DsProGenBo.sp_ClientViewListingDataTable
+        Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal Level As Integer) As DsProGenBo.sp_ClientViewListingDataTable
         <OperationContract()>
         Function GetClientViewTrans(ByVal FundCode As String, ByVal AgentCode As String, ByVal StockCode As String, ByVal ProductCode As String) As DsProGenBo.sp_ClientViewTransDataTable
         <OperationContract()>
@@ -74,7 +74,7 @@ Namespace RS_Transaction
         <OperationContract()>
         Function GetTranByEventID(ByVal qEventTrxID As String) As DsProGenBo.BoAAAPositionTrnDataTable
         <OperationContract()>
-        Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal arg4 As String) As DsProGenBo.BoAAAPositionTrnDataTable
+        Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal TrnCode As String) As DsProGenBo.BoAAAPositionTrnDataTable
         <OperationContract()>
         Function GetTransactionDataByPurchaseDate_ContraTrade(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal PurchaseDate As Date, ByVal TradeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable
         <OperationContract()>
@@ -108,13 +108,13 @@ Namespace RS_Transaction
         <OperationContract()>
         Function UpdateEqtCorpEvt(ByVal dsTrn As DsProEqtBo.BoEqtEvtDeclareTrnDataTable, ByVal NewValue As Boolean) As String
         <OperationContract()>
-        Sub UpdateEqtTransaction(ByVal Empty As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String)
+        Sub UpdateEqtTransaction(ByVal Empty As String, ByVal qTrnCode As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String)
         <OperationContract()>
         Sub UpdateFoAAATransactionTrn(ByVal DT As DsProGenFo.FoAAATransactionTrnDataTable)
         <OperationContract()>
         Sub UpdateFoTradingLossTrn(ByVal FoTradingLoss As DsProRskMo.FoAAATradingLostTrnDataTable)
         <OperationContract()>
-        Sub UpdateSBLBillingStatus(ByVal arg0 As Integer, ByVal qStockCode As String, ByVal qCPCode As String, ByVal AccDate As Date, ByVal qMasterID As String)
+        Sub UpdateSBLBillingStatus(ByVal BillingStatus As Integer, ByVal qStockCode As String, ByVal qCPCode As String, ByVal AccDate As Date, ByVal qMasterID As String)
         <OperationContract()>
         Sub UpdateServiceView(ByVal ServiceViewDt As DsProGenBo.aaServiceViewDataTable)
         <OperationContract()>

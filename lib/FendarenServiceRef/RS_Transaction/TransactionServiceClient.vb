@@ -44,8 +44,8 @@ Namespace RS_Transaction
             Channel.GenerateCorpEvt(arg0, ExDate, EvtID, Cycle, MsgReturn, Curr)
         End Sub
 
-        Public Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal arg3 As Integer) As DataTable Implements ITransactionService.GetAccountViewListing
-            Return Channel.GetAccountViewListing(Startdate, EndDate, ProdType, arg3)
+        Public Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal ResultSet As Integer) As DataTable Implements ITransactionService.GetAccountViewListing
+            Return Channel.GetAccountViewListing(Startdate, EndDate, ProdType, ResultSet)
         End Function
 
         Public Function GetAfterCorpEvtList(ByVal StockCode As String, ByVal EntStockCode As String, ByVal OrgCode As String, ByVal ExDate As Date, ByVal d_ExePrice As Double, ByVal Ratio As Decimal, ByVal DivRate As Double, ByVal TEDivRate As Double, ByVal TaxRate As Double, ByVal RoundingDecPoint As Integer, ByVal RoundingOpt As Integer, ByVal HoldBasis As Integer, ByVal LiveMode As Boolean, ByVal OthFeeRate As Double, ByVal d_ReinvestPrice As Double, ByVal ReinvestmentDate As Date, ByVal AccartualDate As Date, ByVal Curr As String, ByVal ByGrossProceed As Integer) As DataTable Implements ITransactionService.GetAfterCorpEvtList
@@ -68,8 +68,8 @@ Namespace RS_Transaction
             Return Channel.GetCLAByParcelID(ParcelID)
         End Function
 
-        Public Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal arg5 As Integer) As DsProGenBo.sp_ClientViewListingDataTable Implements ITransactionService.GetClientViewListing
-            Return Channel.GetClientViewListing(HistoryDt, FundCode, arg2, PrincipalCode, ProductType, arg5)
+        Public Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal Level As Integer) As DsProGenBo.sp_ClientViewListingDataTable Implements ITransactionService.GetClientViewListing
+            Return Channel.GetClientViewListing(HistoryDt, FundCode, arg2, PrincipalCode, ProductType, Level)
         End Function
 
         Public Function GetClientViewTrans(ByVal FundCode As String, ByVal AgentCode As String, ByVal StockCode As String, ByVal ProductCode As String) As DsProGenBo.sp_ClientViewTransDataTable Implements ITransactionService.GetClientViewTrans
@@ -148,8 +148,8 @@ Namespace RS_Transaction
             Return Channel.GetTranByEventID(qEventTrxID)
         End Function
 
-        Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal arg4 As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode
-            Return Channel.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(FundCode, StockCode, CpCode, TradeDate, arg4)
+        Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal TrnCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode
+            Return Channel.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(FundCode, StockCode, CpCode, TradeDate, TrnCode)
         End Function
 
         Public Function GetTransactionDataByPurchaseDate_ContraTrade(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal PurchaseDate As Date, ByVal TradeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByPurchaseDate_ContraTrade
@@ -216,8 +216,8 @@ Namespace RS_Transaction
             Return Channel.UpdateEqtCorpEvt(dsTrn, NewValue)
         End Function
 
-        Public Sub UpdateEqtTransaction(ByVal Empty As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String) Implements ITransactionService.UpdateEqtTransaction
-            Channel.UpdateEqtTransaction(Empty, arg1, qFundCode, qStockCode, ImpairDate, calcExchgRate, UnitFaceValue, calcRealisedGnL, arg8, arg9, arg10, arg11, arg12, arg13, Empty2, arg15, AccDate, Empty3, calcPriceCurr, MemoEditRemarks, Now, U_ID, arg22, AccDate2, arg24, arg25, arg26, arg27, arg28, Gain, TaxFreeIncome2, Expenses, arg32, DateValue, arg34, arg35, lngHoldBasis, arg37, arg38, arg39, arg40, arg41, arg42, arg43, arg44, arg45, arg46, DateValue2, rePortfolioCurrency, arg49, Stock, qMasterID, arg52, arg53, arg54, arg55, BankAccNo)
+        Public Sub UpdateEqtTransaction(ByVal Empty As String, ByVal qTrnCode As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String) Implements ITransactionService.UpdateEqtTransaction
+            Channel.UpdateEqtTransaction(Empty, qTrnCode, qFundCode, qStockCode, ImpairDate, calcExchgRate, UnitFaceValue, calcRealisedGnL, arg8, arg9, arg10, arg11, arg12, arg13, Empty2, arg15, AccDate, Empty3, calcPriceCurr, MemoEditRemarks, Now, U_ID, arg22, AccDate2, arg24, arg25, arg26, arg27, arg28, Gain, TaxFreeIncome2, Expenses, arg32, DateValue, arg34, arg35, lngHoldBasis, arg37, arg38, arg39, arg40, arg41, arg42, arg43, arg44, arg45, arg46, DateValue2, rePortfolioCurrency, arg49, Stock, qMasterID, arg52, arg53, arg54, arg55, BankAccNo)
         End Sub
 
         Public Sub UpdateFoAAATransactionTrn(ByVal DT As DsProGenFo.FoAAATransactionTrnDataTable) Implements ITransactionService.UpdateFoAAATransactionTrn
@@ -228,8 +228,8 @@ Namespace RS_Transaction
             Channel.UpdateFoTradingLossTrn(FoTradingLoss)
         End Sub
 
-        Public Sub UpdateSBLBillingStatus(ByVal arg0 As Integer, ByVal qStockCode As String, ByVal qCPCode As String, ByVal AccDate As Date, ByVal qMasterID As String) Implements ITransactionService.UpdateSBLBillingStatus
-            Channel.UpdateSBLBillingStatus(arg0, qStockCode, qCPCode, AccDate, qMasterID)
+        Public Sub UpdateSBLBillingStatus(ByVal BillingStatus As Integer, ByVal qStockCode As String, ByVal qCPCode As String, ByVal AccDate As Date, ByVal qMasterID As String) Implements ITransactionService.UpdateSBLBillingStatus
+            Channel.UpdateSBLBillingStatus(BillingStatus, qStockCode, qCPCode, AccDate, qMasterID)
         End Sub
 
         Public Sub UpdateServiceView(ByVal ServiceViewDt As DsProGenBo.aaServiceViewDataTable) Implements ITransactionService.UpdateServiceView

@@ -113,11 +113,11 @@ Namespace Services
             MsgReturn = String.Join(Environment.NewLine, lines)
         End Sub
 
-        Public Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal arg3 As Integer) As DataTable Implements ITransactionService.GetAccountViewListing
+        Public Function GetAccountViewListing(ByVal Startdate As Date, ByVal EndDate As Date, ByVal ProdType As String, ByVal ResultSet As Integer) As DataTable Implements ITransactionService.GetAccountViewListing
             ' The screen joins three result sets on tagID: 1 the accounts, 2 their holdings history (the holdings closed
             ' from Startdate to EndDate), 3 their clients.
-            Dim result As DataTable = Listing(CStr(Choose(arg3, "AccountViewAcc", "AccountViewByFundHst", "AccountViewClient")), "qProductType", KeyOrAll(ProdType))
-            If arg3 = 2 Then
+            Dim result As DataTable = Listing(CStr(Choose(ResultSet, "AccountViewAcc", "AccountViewByFundHst", "AccountViewClient")), "qProductType", KeyOrAll(ProdType))
+            If ResultSet = 2 Then
                 For Each row As DataRow In result.Rows.Cast(Of DataRow).Where(Function(r) Not InRange(r, "CloseDate", Startdate, EndDate)).ToArray()
                     result.Rows.Remove(row)
                 Next
@@ -215,12 +215,12 @@ Namespace Services
             Return Desc("CPName", "aaAAACounterPartySdf", "qCPCode", Desc("qCPCode", "BoAAAPositionMstHst", "ParcelID", ParcelID, "AND qProductType = 'SBL'"))
         End Function
 
-        Public Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal arg5 As Integer) As DsProGenBo.sp_ClientViewListingDataTable Implements ITransactionService.GetClientViewListing
+        Public Function GetClientViewListing(ByVal HistoryDt As Date, ByVal FundCode As String, ByVal arg2 As String, ByVal PrincipalCode As String, ByVal ProductType As String, ByVal Level As Integer) As DsProGenBo.sp_ClientViewListingDataTable Implements ITransactionService.GetClientViewListing
             ' The holding lines (stored rows) of the funds the principal is tagged to, of the fund and product type
             ' asked; level 1 gives one row a fund, its lines summed, and the other level the lines themselves.
             Dim funds As String() = PrincipalFunds(PrincipalCode)
             Dim lines As DsProGenBo.sp_ClientViewListingDataTable = RowsWhere(New DsProGenBo.sp_ClientViewListingDataTable, Function(r) (funds Is Nothing OrElse funds.Contains(Text(r("FundCode")), StringComparer.OrdinalIgnoreCase)) AndAlso Matches(r, {"FundCode", KeyOrAll(FundCode), "ProductType", KeyOrAll(ProductType)}))
-            If arg5 <> 1 Then Return lines
+            If Level <> 1 Then Return lines
             Dim result As New DsProGenBo.sp_ClientViewListingDataTable
             For Each fund In lines.Rows.Cast(Of DataRow).GroupBy(Function(r) Text(r("FundCode")))
                 Dim first As DataRow = fund.First()
@@ -409,8 +409,8 @@ Namespace Services
             Return Rows(New DsProGenBo.BoAAAPositionTrnDataTable, "qEventTrxID", KeyOrAll(qEventTrxID))
         End Function
 
-        Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal arg4 As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode
-            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "TradeDate", TradeDate, "qTrnCode", arg4)
+        Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal TradeDate As Date, ByVal TrnCode As String) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode
+            Return ListRows(New DsProGenBo.BoAAAPositionTrnDataTable, "qFundCode", KeyOrAll(FundCode), "qStockCode", KeyOrAll(StockCode), "qCPCode", KeyOrAll(CpCode), "TradeDate", TradeDate, "qTrnCode", TrnCode)
         End Function
 
         Public Function GetTransactionDataByPurchaseDate_ContraTrade(ByVal FundCode As String, ByVal StockCode As String, ByVal CpCode As String, ByVal PurchaseDate As Date, ByVal TradeDate As Date) As DsProGenBo.BoAAAPositionTrnDataTable Implements ITransactionService.GetTransactionDataByPurchaseDate_ContraTrade
@@ -632,9 +632,9 @@ Namespace Services
             Return evtID
         End Function
 
-        Public Sub UpdateEqtTransaction(ByVal Empty As String, ByVal arg1 As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String) Implements ITransactionService.UpdateEqtTransaction
+        Public Sub UpdateEqtTransaction(ByVal Empty As String, ByVal qTrnCode As String, ByVal qFundCode As String, ByVal qStockCode As String, ByVal ImpairDate As Date, ByVal calcExchgRate As Double, ByVal UnitFaceValue As Double, ByVal calcRealisedGnL As Double, ByVal arg8 As String, ByVal arg9 As Integer, ByVal arg10 As Integer, ByVal arg11 As Integer, ByVal arg12 As Integer, ByVal arg13 As Integer, ByVal Empty2 As String, ByVal arg15 As Integer, ByVal AccDate As Date, ByVal Empty3 As String, ByVal calcPriceCurr As Integer, ByVal MemoEditRemarks As String, ByVal Now As Date, ByVal U_ID As String, ByVal arg22 As Boolean, ByVal AccDate2 As Date, ByVal arg24 As Integer, ByVal arg25 As String, ByVal arg26 As String, ByVal arg27 As String, ByVal arg28 As Integer, ByVal Gain As Double, ByVal TaxFreeIncome2 As Double, ByVal Expenses As Double, ByVal arg32 As String, ByVal DateValue As Date, ByVal arg34 As Integer, ByVal arg35 As Integer, ByVal lngHoldBasis As Integer, ByVal arg37 As Boolean, ByVal arg38 As Integer, ByVal arg39 As Integer, ByVal arg40 As Integer, ByVal arg41 As Integer, ByVal arg42 As Integer, ByVal arg43 As Integer, ByVal arg44 As Integer, ByVal arg45 As Integer, ByVal arg46 As Integer, ByVal DateValue2 As Date, ByVal rePortfolioCurrency As String, ByVal arg49 As Integer, ByVal Stock As String, ByVal qMasterID As String, ByVal arg52 As Boolean, ByVal arg53 As String, ByVal arg54 As Integer, ByVal arg55 As String, ByVal BankAccNo As String) Implements ITransactionService.UpdateEqtTransaction
             ' One equity transaction of the fund in the stock: a position transaction of its own number.
-            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("EQT"), "qTrnCode", arg1, "qFundCode", qFundCode, "qStockCode", qStockCode, "TradeDate", ImpairDate, "ExchgRate", calcExchgRate, "UnitFaceValue", UnitFaceValue, "Proceed", calcRealisedGnL,
+            Insert("BoAAAPositionTrn", "qEventTrxID", NextNo("EQT"), "qTrnCode", qTrnCode, "qFundCode", qFundCode, "qStockCode", qStockCode, "TradeDate", ImpairDate, "ExchgRate", calcExchgRate, "UnitFaceValue", UnitFaceValue, "Proceed", calcRealisedGnL,
                    "SettlementDate", AccDate, "Remarks", MemoEditRemarks, "KeyInBy", U_ID, "KeyInDate", Now, "AccDate", AccDate2, "RealisedGain", Gain, "TaxFreeIncome", TaxFreeIncome2, "Expenses", Expenses, "HoldBasis", lngHoldBasis, "qRefStockCode", Stock, "qMasterID", qMasterID)
         End Sub
 
@@ -646,10 +646,10 @@ Namespace Services
             Save(FoTradingLoss)
         End Sub
 
-        Public Sub UpdateSBLBillingStatus(ByVal arg0 As Integer, ByVal qStockCode As String, ByVal qCPCode As String, ByVal AccDate As Date, ByVal qMasterID As String) Implements ITransactionService.UpdateSBLBillingStatus
+        Public Sub UpdateSBLBillingStatus(ByVal BillingStatus As Integer, ByVal qStockCode As String, ByVal qCPCode As String, ByVal AccDate As Date, ByVal qMasterID As String) Implements ITransactionService.UpdateSBLBillingStatus
             ' The billing status (its flag, 2 when billed) of the lent stock's generated billing.
             For Each row As DataRow In Table("v_BoAAAPositionTrnXtra").Select().Where(Function(r) Same(r("qStockCode"), qStockCode) AndAlso Same(r("qCPCode"), qCPCode) AndAlso Same(r("qMasterID"), qMasterID))
-                row("CshRollOverFlag") = arg0
+                row("CshRollOverFlag") = BillingStatus
             Next
             Table("v_BoAAAPositionTrnXtra").AcceptChanges()
         End Sub
