@@ -192,8 +192,8 @@ Namespace RS_UtilityService
             Return Channel.GetTranInvType(qFundCode, qStockCode, productType, tradeDate, trnCode, isBuy)
         End Function
 
-        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Double = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
-            Return Channel.AutoCreateSecurity(qStockCode, stockName, description, productType, assetClass, qCPCode, currencyCode, p8, p9, p10, p11, p12, p13, p14, p15, p16, p17, p18)
+        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal assetAccType As String = "", Optional ByVal p9 As String = "", Optional ByVal derType As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal approved As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal calcMethod As Integer = 0, Optional ByVal currencyPair As String = "", Optional ByVal interestRate As Double = 0, Optional ByVal dayCountBasis As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
+            Return Channel.AutoCreateSecurity(qStockCode, stockName, description, productType, assetClass, qCPCode, currencyCode, assetAccType, p9, derType, p11, approved, p13, p14, calcMethod, currencyPair, interestRate, dayCountBasis)
         End Function
 
         Public Function DownloadFileBytes(ByVal folder As String, ByVal fileName As String) As Byte() Implements IUtilityService.DownloadFileBytes

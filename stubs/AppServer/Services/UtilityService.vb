@@ -231,15 +231,15 @@ Namespace Services
             Return If(Find("qInvType", "aaAAAFundSdf", "qFundCode", qFundCode), "")
         End Function
 
-        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal p8 As String = "", Optional ByVal p9 As String = "", Optional ByVal p10 As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal p12 As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal p15 As Integer = 0, Optional ByVal p16 As String = "", Optional ByVal p17 As Double = 0, Optional ByVal p18 As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
-            ' The new code among the securities, of the asset account type p8 (approved unless p12 is False, when it waits
+        Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal assetAccType As String = "", Optional ByVal p9 As String = "", Optional ByVal derType As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal approved As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal calcMethod As Integer = 0, Optional ByVal currencyPair As String = "", Optional ByVal interestRate As Double = 0, Optional ByVal dayCountBasis As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
+            ' The new code among the securities, of the asset account type assetAccType (approved unless approved is False, when it waits
             ' for approval: Inactive 99, as the deal screens read it) and, for a derivative (asset class DEV), its derivative
-            ' row linked to itself, of the derivative type p10, with its counterparty, currency, currency pair (p16),
-            ' calculation method or payment formula (p15), interest rate (p17) and day count basis (p18, -1 for none),
+            ' row linked to itself, of the derivative type derType, with its counterparty, currency, currency pair (currencyPair),
+            ' calculation method or payment formula (calcMethod), interest rate (interestRate) and day count basis (dayCountBasis, -1 for none),
             ' where the deal saves and the screens look it up.
-            Upsert("aaAAASecuritySdf", 1, "qStockCode", qStockCode, "StockName", stockName, "qProductType", productType, "qAssetClass", assetClass, "StockCurrency", currencyCode, "Inactive", If(p12, 0, 99), "qAssetAccType", p8)
-            If assetClass = "DEV" Then Upsert("aaDerSecurityPdf", 1, "qStockCode", qStockCode, "qDerLink", qStockCode, "qDerType", p10, "qCPCode", qCPCode, "DerDescription", description, "Description", description, "qCurrencyCode", currencyCode, "qCurrencyPair", p16,
-                                              "iCalcMethod", p15, "fIntRate", p17, "Basis", If(p18 < 0, Nothing, CObj(p18)))
+            Upsert("aaAAASecuritySdf", 1, "qStockCode", qStockCode, "StockName", stockName, "qProductType", productType, "qAssetClass", assetClass, "StockCurrency", currencyCode, "Inactive", If(approved, 0, 99), "qAssetAccType", assetAccType)
+            If assetClass = "DEV" Then Upsert("aaDerSecurityPdf", 1, "qStockCode", qStockCode, "qDerLink", qStockCode, "qDerType", derType, "qCPCode", qCPCode, "DerDescription", description, "Description", description, "qCurrencyCode", currencyCode, "qCurrencyPair", currencyPair,
+                                              "iCalcMethod", calcMethod, "fIntRate", interestRate, "Basis", If(dayCountBasis < 0, Nothing, CObj(dayCountBasis)))
             Return True
         End Function
 
