@@ -10,7 +10,7 @@ Namespace RS_RadarReport
         <OperationContract()>
         Function GetProcSetting(ByVal cmbProcName As String) As dsClReportWizard.aaAAARptUserRptProcSettingDataTable
         <OperationContract()>
-        Function GetDynamicReportData(ByVal QueryType As Integer, ByVal fn_GetMonthEndDate As String, ByVal FieldList As String, ByVal FilterField As String, ByVal GetBoBizDate As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable
+        Function GetDynamicReportData(ByVal QueryType As Integer, ByVal SourceName As String, ByVal FieldList As String, ByVal FilterField As String, ByVal FilterValue As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable
         <OperationContract()>
         Function GetReportWizardRecord(ByVal v_sRepID As String) As dsSDFGeneral.aaAAARepWizSdfDataTable
         <OperationContract()>

@@ -20,8 +20,8 @@ Namespace RS_RadarReport
             Return Channel.GetProcSetting(cmbProcName)
         End Function
 
-        Public Function GetDynamicReportData(ByVal QueryType As Integer, ByVal fn_GetMonthEndDate As String, ByVal FieldList As String, ByVal FilterField As String, ByVal GetBoBizDate As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable Implements IRadarReportService.GetDynamicReportData
-            Return Channel.GetDynamicReportData(QueryType, fn_GetMonthEndDate, FieldList, FilterField, GetBoBizDate, FilterOperator, p7, OrderBy)
+        Public Function GetDynamicReportData(ByVal QueryType As Integer, ByVal SourceName As String, ByVal FieldList As String, ByVal FilterField As String, ByVal FilterValue As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable Implements IRadarReportService.GetDynamicReportData
+            Return Channel.GetDynamicReportData(QueryType, SourceName, FieldList, FilterField, FilterValue, FilterOperator, p7, OrderBy)
         End Function
 
         Public Function GetReportWizardRecord(ByVal v_sRepID As String) As dsSDFGeneral.aaAAARepWizSdfDataTable Implements IRadarReportService.GetReportWizardRecord

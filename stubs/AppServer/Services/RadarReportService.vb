@@ -21,9 +21,9 @@ Namespace Services
         ''' by the last argument. A source that joins tables and type 2 (a database function) answer
         ''' an empty table.
         ''' </summary>
-        Public Function GetDynamicReportData(ByVal QueryType As Integer, ByVal fn_GetMonthEndDate As String, ByVal FieldList As String, ByVal FilterField As String, ByVal GetBoBizDate As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable Implements IRadarReportService.GetDynamicReportData
+        Public Function GetDynamicReportData(ByVal QueryType As Integer, ByVal SourceName As String, ByVal FieldList As String, ByVal FilterField As String, ByVal FilterValue As String, ByVal FilterOperator As String, ByVal p7 As String, ByVal OrderBy As String) As DataTable Implements IRadarReportService.GetDynamicReportData
             Dim result As New DataTable("GetDynamicReportData")
-            Dim source As String = If(fn_GetMonthEndDate, "").Trim()
+            Dim source As String = If(SourceName, "").Trim()
             If QueryType <> 1 OrElse source = "" OrElse source.Contains(" ") Then Return result
             Dim store As DataTable = Table(source)
             Dim fields As New List(Of String)
@@ -38,7 +38,7 @@ Namespace Services
             Dim rows As IEnumerable(Of DataRow) = store.Rows.Cast(Of DataRow)()
             If Not String.IsNullOrEmpty(FilterField) Then
                 Dim notEqual As Boolean = (If(FilterOperator, "=").Trim() = "<>")
-                rows = If(store.Columns.Contains(FilterField), rows.Where(Function(r) Same(r(FilterField), GetBoBizDate) Xor notEqual).ToList(), New List(Of DataRow))
+                rows = If(store.Columns.Contains(FilterField), rows.Where(Function(r) Same(r(FilterField), FilterValue) Xor notEqual).ToList(), New List(Of DataRow))
             End If
             For Each r In rows
                 result.Rows.Add(fields.Select(Function(f) If(store.Columns.Contains(f), r(f), DBNull.Value)).ToArray())
