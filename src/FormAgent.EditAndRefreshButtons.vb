@@ -227,8 +227,8 @@ Partial Public Class FormAgent
     End Sub
 
     ''' <summary>
-    ''' The view raises DoubleClick for any part of it, so
-    ''' the focused row is edited wherever the click landed.
+    ''' The view raises DoubleClick for any part of it, so the focused row is edited wherever the
+    ''' click landed.
     ''' </summary>
     Private Sub gvAgentLicense_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gvAgentLicense.DoubleClick
         Try

@@ -232,7 +232,7 @@ Namespace Services
         End Function
 
         Public Function AutoCreateSecurity(ByVal qStockCode As String, ByVal stockName As String, ByVal description As String, ByVal productType As String, ByVal assetClass As String, ByVal qCPCode As String, ByVal currencyCode As String, Optional ByVal assetAccType As String = "", Optional ByVal p9 As String = "", Optional ByVal derType As String = "", Optional ByVal p11 As Integer = 0, Optional ByVal approved As Boolean = False, Optional ByVal p13 As String = "", Optional ByVal p14 As String = "", Optional ByVal calcMethod As Integer = 0, Optional ByVal currencyPair As String = "", Optional ByVal interestRate As Double = 0, Optional ByVal dayCountBasis As Integer = 0) As Boolean Implements IUtilityService.AutoCreateSecurity
-            ' The new code among the securities, of the asset account type assetAccType (approved unless approved is False, when it waits
+            ' The new code among the securities, of the asset account type assetAccType (approved unless the approved flag is False, when it waits
             ' for approval: Inactive 99, as the deal screens read it) and, for a derivative (asset class DEV), its derivative
             ' row linked to itself, of the derivative type derType, with its counterparty, currency, currency pair (currencyPair),
             ' calculation method or payment formula (calcMethod), interest rate (interestRate) and day count basis (dayCountBasis, -1 for none),
