@@ -679,6 +679,27 @@ Public Class ScreensOfFundReportsAndSblTests
         Assert.Empty(Messages)
     End Sub
 
+    ' CASH > Money Market Report Printing: Load groups the funds' cash flow; a fund with additional cash
+    ' shows it summed in the group footer as an amount, like the other sums.
+    <Fact>
+    Public Sub MoneyMarketReportGroupFooterSumsTheAdditionalCash()
+        SignIn()
+        Dim fund01 As DataRow = StoreRows("sp_RptRCCashFlowDetails", "qFundCode", "FUND01")(0)
+        Dim shown As String = Nothing
+        Dim UC As New UCRCRptPrinting
+        fund01("AdditionalCash") = "2500.5"
+        Try
+            OpenTab(UC, "Money Market Report",
+                    Sub()
+                        Press(UC, "btnLoadNOCF")
+                        shown = ViewOf(UC, "GcCashFlow").GroupSummary.Single(Function(s) s.FieldName = "AdditionalCash").SummaryText
+                    End Sub)
+        Finally
+            fund01("AdditionalCash") = "0"
+        End Try
+        Assert.Equal(2500.5D.ToString("n2"), shown)
+    End Sub
+
     ' CASH > Non-Omnibus Placement Editing: Load Placement lists the placements maturing on the chosen date
     ' with each fund's cash left, the interest due and no injection where the placement is its principal and
     ' interest; a changed injection recomputes them; a selected
