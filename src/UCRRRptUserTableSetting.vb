@@ -56,7 +56,7 @@ Public Class UCRRRptUserTableSetting
         If Len(str_DefValue) > 0 Then str_DefValue = str_DefValue.Substring(1)
         If Len(str_CaptionValue) > 0 Then str_CaptionValue = str_CaptionValue.Substring(1)
 
-        FendarenServices.RadarReportService.SaveProcSettingAsync(cmbProcName.EditValue, CmbProcType.EditValue, MemoQuery.EditValue, str_Param, str_AutoValue, str_Path, str_Template, str_FileType, str_DefValue, str_CaptionValue)
+        FendarenServices.RadarReportService.SaveProcSetting(cmbProcName.EditValue, CmbProcType.EditValue, MemoQuery.EditValue, str_Param, str_AutoValue, str_Path, str_Template, str_FileType, str_DefValue, str_CaptionValue)
 
         If txtUrl.Text <> "" And txtUser.Text <> "" And txtPassword.Text <> "" Then
             Using oTran As New System.Transactions.TransactionScope
@@ -234,7 +234,7 @@ Public Class UCRRRptUserTableSetting
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
         Try
             If cmbProcName.EditValue <> "" Then
-                FendarenServices.RadarReportService.DeleteProcSettingAsync(cmbProcName.EditValue)
+                FendarenServices.RadarReportService.DeleteProcSetting(cmbProcName.EditValue)
 
             End If
 
