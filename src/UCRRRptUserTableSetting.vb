@@ -275,8 +275,8 @@ Public Class UCRRRptUserTableSetting
     End Sub
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
-        If keyData = Keys.Delete Then grdVMst.DeleteSelectedRows()
-        If keyData = Keys.Insert Then
+        If keyData = Keys.Delete AndAlso grdMst.ContainsFocus AndAlso Not grdVMst.IsEditing Then grdVMst.DeleteSelectedRows()
+        If keyData = Keys.Insert AndAlso grdMst.ContainsFocus Then
             Dim v_DT As DataTable = grdMst.DataSource
             v_DT.Rows.Add(v_DT.NewRow)
         End If

@@ -648,6 +648,28 @@ Public Class ScreensOfFundReportsAndSblTests
         Assert.Equal("@Fund,|@AsAt,", CStr(saved("Param")))
     End Sub
 
+    ' REPORT > DataSource Setting: the Delete key pressed in the query box is the query box's, and the
+    ' parameter read from the query stays listed.
+    <Fact>
+    Public Sub DataSourceSettingKeepsTheParameterWhenDeleteIsPressedInTheQuery()
+        SignIn()
+        Dim UC As New UCRRRptUserTableSetting
+        Dim rowsAfter As Integer = -1
+        OpenTab(UC, "Datasource Setting",
+                Sub()
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "CmbProcType").SetMyValue("E")
+                    Dim memo As DevExpress.XtraEditors.MemoEdit = Find(Of DevExpress.XtraEditors.MemoEdit)(UC, "MemoQuery")
+                    memo.EditValue = "SELECT * FROM BoAAAPositionMst WHERE qFundCode = @Fund"
+                    Press(UC, "btnReadParam")
+                    ViewOf(UC, "grdMst").SelectRow(0)
+                    memo.Focus()
+                    Dim key As Message = Message.Create(memo.Handle, &H100, New IntPtr(CInt(Keys.Delete)), IntPtr.Zero)
+                    memo.PreProcessMessage(key)
+                    rowsAfter = ViewOf(UC, "grdMst").RowCount
+                End Sub)
+        Assert.Equal(1, rowsAfter)
+    End Sub
+
     ' CASH > Money Market Report Printing: Load lists each fund's cash flow for the business date, with
     ' the cash available and the closing bank balance. On the placement page, Load lists the placements
     ' with the financial institution chosen, with their principal and interest and the interest due.
