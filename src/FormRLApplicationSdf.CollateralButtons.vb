@@ -29,14 +29,14 @@ Partial Public Class FormRLApplicationSdf
         End Try
     End Sub
     ''' <summary>
-    ''' This handles both KeyDown and KeyUp, so one key press runs this body twice.
+    ''' This handles KeyDown only, so one key press runs this body once.
     ''' </summary>
-    Private Sub gvCollateralMst_KeyDown(sender As Object, e As KeyEventArgs) Handles gvCollateralMst.KeyDown, gvCollateralMst.KeyUp
+    Private Sub gvCollateralMst_KeyDown(sender As Object, e As KeyEventArgs) Handles gvCollateralMst.KeyDown
         Try
             If e.KeyCode = Keys.Insert Then
                 Dim newRowHandle As Integer = gvCollateralMst.RowCount - 1
                 ' A new row is added only when the grid is empty (handle -1) or the last row has
-                ' an asset class, so the second pass of the same press adds no extra blank row.
+                ' an asset class, so a second press adds no extra blank row.
                 If gvCollateralMst.GetRowCellValue(newRowHandle, gccCAssetClass) <> "" Or newRowHandle = -1 Then
                     AddNewCollateralGrid()
                 End If

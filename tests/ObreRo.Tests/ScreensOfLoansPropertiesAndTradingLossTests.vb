@@ -1399,6 +1399,31 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Assert.Equal(amount, CDec(after("ProposedLoanAmt")))
     End Sub
 
+    ' Loan > Application: with two collateral rows, one press of the Delete key in the collateral
+    ' grid deletes the focused row only.
+    <Fact>
+    Public Sub LoanApplicationDeleteKeyDeletesOneCollateralRow()
+        SignIn()
+        Dim left As List(Of String) = Nothing
+        Dim frm As New FormRLApplicationSdf
+        OpenDialog(frm, Sub()
+                            frm.xtcLoanApp.SelectedTabPage = frm.xtpCollateral
+                            frm.cmbCollateral.SelectedIndex = 1
+                            frm.btnAddCollateral.PerformClick()
+                            frm.gvCollateralMst.SetFocusedRowCellValue("qAssetClass", "PROPERTY")
+                            frm.btnAddCollateral.PerformClick()
+                            frm.gvCollateralMst.SetFocusedRowCellValue("qAssetClass", "SHARES")
+                            frm.gvCollateralMst.UpdateCurrentRow()
+                            frm.gvCollateralMst.FocusedRowHandle = 0
+                            Dim rows As Control = frm.gcCollateralMst.Controls.OfType(Of DataGridView)().First()
+                            For Each keyEvent As String In {"OnKeyDown", "OnKeyUp"}
+                                GetType(Control).GetMethod(keyEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {New KeyEventArgs(Keys.Delete)})
+                            Next
+                            left = Enumerable.Range(0, frm.gvCollateralMst.RowCount).Select(Function(i) CStr(frm.gvCollateralMst.GetRowCellValue(i, "qAssetClass"))).ToList()
+                        End Sub)
+        Assert.Equal({"SHARES"}, left.ToArray())
+    End Sub
+
     ' Loan > Application: an application saved with loan type Other and text holding a hyphen shows
     ' the text whole when opened again, on the application form and on the approval form.
     <Fact>
