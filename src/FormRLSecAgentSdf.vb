@@ -22,6 +22,8 @@ Public Class FormRLSecAgentSdf
         Try
             If dvpSecAgent.Validate Then
                 If m_sSecAgentCode = "" Then
+                    ' A row left by a save the service refused is dropped, so only this one is sent.
+                    DTSecAgent.Clear()
                     Dim objRow As BoLonSecAgentSdfRow = DTSecAgent.NewBoLonSecAgentSdfRow
                     objRow.qSecAgentCode = txtSecAgentCode.Text
                     objRow.SecAgentName = txtSecAgentName.Text

@@ -70,6 +70,42 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Assert.Equal(MainMdl.MYLanguage.Str_RecordSaved, Assert.Single(Messages))
     End Sub
 
+    ' Loan > Setting > Security Agent: a new agent whose first save the server refuses is saved once,
+    ' under the code corrected before the second save.
+    <Fact>
+    Public Sub NewSecurityAgentRefusedOnceIsSavedOnlyUnderItsCorrectedCode()
+        SignIn()
+        Dim stamp As String = DateTime.Now.ToString("HHmmssfff")
+        Dim agents As DataTable = AppServer.Store.Table("BoLonSecAgentSdf")
+        Dim refused As Boolean = False
+        Dim refuseOnce As DataRowChangeEventHandler = Sub(s, e)
+                                                          If e.Action = DataRowAction.Add AndAlso Not refused Then
+                                                              refused = True
+                                                              Throw New InvalidOperationException("Agent code refused")
+                                                          End If
+                                                      End Sub
+        Dim frm As New FormRLSecAgentSdf
+        AddHandler agents.RowChanging, refuseOnce
+        Try
+            OpenDialog(frm, Sub()
+                                frm.txtSecAgentCode.Text = "SA" & stamp
+                                frm.txtSecAgentName.Text = "Agent " & stamp
+                                frm.txtAddress.Text = "1 Jalan Test"
+                                frm.txtContactPerson.Text = "Ali"
+                                frm.txtContactNo.Text = "0312345678"
+                                frm.btnSave.PerformClick()
+                                frm.txtSecAgentCode.Text = "SB" & stamp
+                                frm.btnSave.PerformClick()
+                            End Sub)
+        Finally
+            RemoveHandler agents.RowChanging, refuseOnce
+        End Try
+        Assert.True(refused)
+        Assert.Empty(agents.Select("qSecAgentCode = 'SA" & stamp & "'"))
+        Assert.Single(agents.Select("qSecAgentCode = 'SB" & stamp & "'"))
+        Assert.Equal(MainMdl.MYLanguage.Str_RecordSaved, Messages.Last())
+    End Sub
+
     ' Derivative > Currency Forward > Currency Hedge: a fund's hedge positions are listed with the
     ' order amount opposite to the hedge needed, rounded down as chosen; Select ticks them all; all
     ' funds list every fund's positions.
