@@ -167,18 +167,27 @@ Public Class FormRadarStockGenBroComEmail
                                         Dim drTAPReport As FendarenServiceRef.RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
                                         drTAPReport = New RS_RadarStock.DsProEqtFo.FoEqtPositionTrnDataTable
                                         ' One service call per fund and stock. The lookup takes no
-                                        ' price, so two price columns for one stock both show the
-                                        ' first matching row.
+                                        ' trade code or price, so the fund's rows of this column's
+                                        ' trade code and price are added up here, with the same
+                                        ' AlloQty and Uploaded filters as the column's total.
                                         drTAPReport = FendarenServices.RadarStockService.GetFoEqtPositionTrnByFundStockCP(drCP(i2)("qFundCode").ToString, drStockCP(iStock)("qStockCode"), CmbCounterParty.Text)
-                                        If drTAPReport.Rows.Count > 0 Then
+                                        Dim decAlloQty As Decimal = 0
+                                        Dim blnHasAllo As Boolean = False
+                                        For Each drTrn As RS_RadarStock.DsProEqtFo.FoEqtPositionTrnRow In drTAPReport.Rows
+                                            If drTrn("Uploaded").ToString <> "C" AndAlso drTrn("qTrnCode").ToString = drStockCP(iStock)("qTrnCode").ToString AndAlso drTrn.AlloQty <> 0 AndAlso drTrn.AlloPrice = drStockCP(iStock)("AlloPrice") Then
+                                                decAlloQty = decAlloQty + drTrn.AlloQty
+                                                blnHasAllo = True
+                                            End If
+                                        Next
+                                        If blnHasAllo Then
                                             ' Rounds then groups digits with no decimals, e.g.
                                             ' 12345.6 gives "12,346"; Math.Round rounds halves to
                                             ' even, so 2.5 gives "2".
-                                            strEmail = strEmail & (FormatNumber(Math.Round(drTAPReport(0).AlloQty, 0).ToString, 0, TriState.False, TriState.UseDefault, TriState.True))
+                                            strEmail = strEmail & (FormatNumber(Math.Round(decAlloQty, 0).ToString, 0, TriState.False, TriState.UseDefault, TriState.True))
                                             strEmail = strEmail & ("</TD>")
                                         Else
                                             ' A dash marks a fund with no allocation in that
-                                            ' stock.
+                                            ' column.
                                             strEmail = strEmail & ("-</TD>")
                                         End If
                                     End If

@@ -113,6 +113,43 @@ Public Class EquityOrderScreensTests
         Assert.Contains("Executing Firm: BRK02 - Epsilon Securities", bodyText)
     End Sub
 
+    ' EQUITY > Generate Broker Confirmation: a stock the broker bought for two funds and also sold
+    ' for one gets a column of each; each fund's cell shows its own allocation in that column, so
+    ' the funds' cells add up to the column's total done.
+    <Fact>
+    Public Sub BrokerConfirmationEmailShowsEachFundsAllocationsAddingUpToTheTotalDone()
+        SignIn()
+        Dim outbox As String = Microsoft.Office.Interop.Outlook.MailItem.OutboxFolder
+        IO.Directory.CreateDirectory(outbox)
+        Dim before As New HashSet(Of String)(IO.Directory.GetFiles(outbox))
+        AppServer.Store.Insert("FoEqtPositionTrn", "qStkTrnID", "STKE5819S1", "qFundCode", "FUND01", "qStockCode", "5819", "qCPCode", "BRK02", "qTrnCode", "SS", "AlloQty", 1000D, "AlloPrice", 20.5D, "Uploaded", "A", "OrderGrpID", "GRPE0005819S")
+        Dim frmRadarStockGenerateBrokerConfirmationEmail As New ObreRo.FormRadarStockGenBroComEmail()
+        Try
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Clients\Mail", "", "Mail stand-in")
+            OpenDialog(frmRadarStockGenerateBrokerConfirmationEmail, Sub()
+                                                                         Find(Of FendarenControls.FendarenLookUpEdit)(frmRadarStockGenerateBrokerConfirmationEmail, "CmbCounterParty").SetMyValue("BRK02")
+                                                                         Press(frmRadarStockGenerateBrokerConfirmationEmail, "BtnGen")
+                                                                     End Sub)
+        Finally
+            Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Clients\Mail", False)
+            AppServer.Store.Delete("FoEqtPositionTrn", "qStkTrnID", "STKE5819S1")
+        End Try
+        Dim mail As String = IO.File.ReadAllText(IO.Directory.GetFiles(outbox).Single(Function(f) Not before.Contains(f)))
+        Dim bodyText As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(mail.Split({vbCrLf & vbCrLf}, StringSplitOptions.None)(2).Split({vbCrLf & "--"}, StringSplitOptions.None)(0)))
+        Dim qty As Func(Of String, Decimal) = Function(cell) If(cell = "-", 0D, Decimal.Parse(cell, Globalization.NumberStyles.Number))
+        Dim sections = Text.RegularExpressions.Regex.Matches(bodyText, "<TABLE.*?</TABLE>", Text.RegularExpressions.RegexOptions.Singleline).Cast(Of Text.RegularExpressions.Match)().ToList()
+        Assert.NotEmpty(sections)
+        Assert.Contains("SELL", bodyText)
+        For Each section In sections
+            ' the rows' cells: stock names, BUY / SELL, a row a fund, Total Done, Price Done
+            Dim rows = Text.RegularExpressions.Regex.Matches(section.Value, "<TR>(.*?)</TR>", Text.RegularExpressions.RegexOptions.Singleline).Cast(Of Text.RegularExpressions.Match)().Select(Function(r) Text.RegularExpressions.Regex.Matches(r.Value, "<TD[^>]*>(.*?)</TD>").Cast(Of Text.RegularExpressions.Match)().Select(Function(c) Text.RegularExpressions.Regex.Replace(c.Groups(1).Value, "<[^>]+>", "")).ToList()).ToList()
+            Dim funds = rows.Skip(2).Take(rows.Count - 4).ToList()
+            For column As Integer = 1 To rows(0).Count - 1
+                Assert.Equal(qty(rows(rows.Count - 2)(column)), funds.Sum(Function(f) qty(f(column))))
+            Next
+        Next
+    End Sub
+
     ' EQUITY > Order Amendment: picking the stock opens its order list; the order group picked
     ' there is loaded with its funds; a fund's rule maximum opens its limit details; saving with
     ' every quantity 0 is refused; new quantities, price and broker are saved to the orders.
