@@ -106,9 +106,12 @@ Public Class UtfScreensTests
         SignIn()
         Dim frmSeq As New ObreRo.FormSDFProcessSequence
         Dim lockedCount As Integer = -1, addedCount As Integer = -1
+        Dim rootShown As String = Nothing, processType As String = Nothing
         OpenDialog(frmSeq, Sub()
                                Dim cmb = Find(Of DevExpress.XtraEditors.ComboBoxEdit)(frmSeq, "cmbProcessTypeID")
                                cmb.SelectedIndex = 0
+                               processType = CStr(cmb.EditValue)
+                               rootShown = frmSeq.gvScriptList.GetRowCellDisplayText(0, frmSeq.gccRootScriptID)
                                Dim selected = Find(Of DevExpress.XtraGrid.GridControl)(frmSeq, "gcScriptListSelected")
                                Press(frmSeq, "btnAdd")
                                lockedCount = ListedIn(selected, "qScriptID").Count
@@ -121,6 +124,8 @@ Public Class UtfScreensTests
                                Press(frmSeq, "btnSave")
                            End Sub)
         Assert.Equal({"Record Saved"}, Messages.ToArray())
+        ' the script list's root script column shows the scripts' root script, the process type
+        Assert.Equal(processType, rootShown)
         Assert.Equal(lockedCount + 1, addedCount)
         Dim seqOf = Function(id As String) CInt(StoreRows("BoUTFProcessSequenceSdf", "qScriptID = '" & id & "'")(0)("Sequence"))
         Assert.Equal(addedCount - 1, seqOf("UTFDISTRIBUTION"))
