@@ -160,6 +160,7 @@ Public Class JoinedScreensTests
         Dim UcInterSwitch As New UcUTFInterSwitch
         Dim switchOut As List(Of String) = Nothing
         Dim switchIn As List(Of String) = Nothing
+        Dim sentBefore As Integer = AppServer.Store.Table("dtData").Rows.Count
         OpenTab(UcInterSwitch, "UTF Inter-Switch Screen", Sub()
                                                               Dim grid As GridControl = Find(Of GridControl)(UcInterSwitch, "gcData")
                                                               Dim mode As RadioGroup = Find(Of RadioGroup)(UcInterSwitch, "rgMode")
@@ -172,5 +173,7 @@ Public Class JoinedScreensTests
         Assert.Equal({"UTFTRNJ01"}, switchOut.ToArray())
         Assert.Equal({60D, 30D}, switchIn.Select(Function(v) CDec(v)).ToArray())
         Assert.Contains("Total Inter-Switch In percentage must be 100%.", Messages)
+        ' the switch turned away is not sent to the server
+        Assert.Equal(sentBefore, AppServer.Store.Table("dtData").Rows.Count)
     End Sub
 End Class
