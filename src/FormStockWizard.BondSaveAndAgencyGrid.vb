@@ -234,11 +234,11 @@ Partial Public Class FormStockWizard
         End Try
     End Sub
 
-    Private Sub txtBndCoupon_EditValueChanged(sender As Object, e As EventArgs) Handles txtBndCoupon.EditValueChanged
+    Private Sub txtBndCoupon_Validated(sender As Object, e As EventArgs) Handles txtBndCoupon.Validated
 
         Try
-            ' Setting Text raises this handler again, so the division repeats until the value is 1
-            ' or below: 250 becomes 2.5 and then 0.025, while 5 becomes 0.05 and stops there.
+            ' A coupon typed as a percent is turned into its fraction once the box is left, so a
+            ' value such as 5.25 can be typed in full first: 5.25 becomes 0.0525.
             If txtBndCoupon.Text > 1 Then
                 txtBndCoupon.Text = txtBndCoupon.Text / 100
             End If

@@ -451,4 +451,24 @@ Public Class ScreensOfBondDealsAndStockWizardTests
         Assert.Equal(newCode, Convert.ToString(saved("qEqtLink")))
         Assert.Single(AppServer.Store.Table("aaEqtSecurityPdf").Select().Where(Function(r) Convert.ToString(r("qEqtLink")) = newCode))
     End Sub
+
+    ' A bond's coupon of 5.25 percent typed key by key is taken whole and held as its fraction once the
+    ' box is left.
+    <Fact>
+    Public Sub StockSecurityWizardTakesABondCouponTypedKeyByKey()
+        SignIn()
+        Dim frm As New FormStockWizard
+        Dim coupon As Object = Nothing
+        OpenDialog(frm, Sub()
+                            Dim box As TextEdit = Find(Of TextEdit)(frm, "txtBndCoupon")
+                            Dim inner As TextBox = box.Controls.OfType(Of TextBox)().First()
+                            inner.Clear()
+                            For Each key As Char In "5.25"
+                                inner.AppendText(key)
+                            Next
+                            box.DoValidate()
+                            coupon = box.EditValue
+                        End Sub)
+        Assert.Equal(0.0525D, Convert.ToDecimal(coupon))
+    End Sub
 End Class
