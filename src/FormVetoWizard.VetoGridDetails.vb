@@ -179,7 +179,7 @@ Partial Public Class FormVetoWizard
                 Dim sVeto As String
                 frm = New FormVetoSector
 
-                frm.Init(sender.GetFocusedRowCellValue("VS_FundCode"), "F", sender.GetFocusedRowCellValue("VS_Value"))
+                frm.Init(sender.GetFocusedRowCellValue("VS_StockCode"), "S", sender.GetFocusedRowCellValue("VS_Value"))
                 frm.ShowDialog()
 
                 sVeto = frm.ReturnSelectedSector()

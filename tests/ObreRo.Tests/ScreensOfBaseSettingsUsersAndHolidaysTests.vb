@@ -726,6 +726,40 @@ Public Class ScreensOfBaseSettingsUsersAndHolidaysTests
         Assert.Contains(StoreRows("_VetoStock"), Function(r) Convert.ToString(r("VS_StockCode")) = "1155" AndAlso Convert.ToString(r("VS_Veto")) = "GAMING")
     End Sub
 
+    ' Edit by stock, a Sector veto added to the stock: clicking its row opens the sector picker for
+    ' that stock, not for a fund.
+    <Fact>
+    Public Sub VetoWizardOpensTheSectorPickerForTheStockOfAStockSectorVeto()
+        SignIn()
+        Dim vetoes As DataTable = AppServer.Store.Table("_Veto")
+        Dim sector As DataRow = vetoes.Rows.Add("Sector", "Vetoed sectors", "Stock")
+        vetoes.AcceptChanges()
+        Dim heading As String = Nothing
+        Try
+            Dim edit As New FormVetoWizard
+            edit.init()
+            OpenDialog(edit, Sub()
+                                 Dim wizard As DevExpress.XtraWizard.WizardControl = Find(Of DevExpress.XtraWizard.WizardControl)(edit, "WizardVetoControl")
+                                 Find(Of ComboBoxEdit)(edit, "CmbVetoMode").SelectedIndex = 1
+                                 Find(Of ComboBoxEdit)(edit, "CmbStep2Edit").SelectedIndex = 1
+                                 Dim item As LookUpEdit = Find(Of LookUpEdit)(edit, "CmbStep3Stock")
+                                 TypeInto(item, "1155")
+                                 item.EditValue = "Malayan Banking Berhad"
+                                 WizardButton(wizard, wizard.NextText).PerformClick()
+                                 FocusRow(edit, "gcVetoList", "Ve_Veto", "Sector")
+                                 Press(edit, "btnVetoAdd")
+                                 FocusRow(edit, "gcVetoListSelected", "VS_Veto", "Sector")
+                                 WhenShown(Of FormVetoSector)(Sub(picker) heading = Find(Of GroupControl)(picker, "grpVetoSector").Text)
+                                 Dim table As DataGridView = Find(Of GridControl)(edit, "gcVetoListSelected").Controls.OfType(Of DataGridView)().First()
+                                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {EventArgs.Empty})
+                             End Sub)
+        Finally
+            sector.Delete()
+            vetoes.AcceptChanges()
+        End Try
+        Assert.Equal(String.Format(MYLanguage.Str_PlsSelectSector, "S", "1155"), heading)
+    End Sub
+
     <Fact>
     Public Sub LimitWizardListsAFundsLimitsAndDeletesOneConfirmed()
         SignIn()
