@@ -92,10 +92,11 @@ Partial Public Class FormUnitPricingUnitInput
                 BandedGridViewUPInput.BestFitColumns()
 
 
+            Else
+                ' Excel was started before the dialog, so it is quit here when the dialog was
+                ' cancelled; an import has already quit and released it above.
+                oXL.Quit()
             End If
-            ' Excel was started before the dialog, so it is quit here even when the dialog was
-            ' cancelled.
-            oXL.Quit()
             ' This also runs after a cancelled dialog, with an empty sRowError.
             CheckPrice(sRowError)
 
