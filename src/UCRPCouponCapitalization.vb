@@ -99,11 +99,11 @@ Public Class UCRPCouponCapitalization
                 FendarenServices.ProcessingService.RollBondService(dtpAccDate.DateTime, driginal, txtFund.Text, TxtStock.Text, TxtMasterId.Text, False)
 
                 MsgBox("Done", MsgBoxStyle.Information, "Coupon Capitalization")
+                ' Only a save that passed validation reloads the grid and clears the entry fields;
+                ' a refused one keeps them for the user to correct.
+                LoadGridDetails()
+                Init2()
             End If
-            ' This runs whether or not validation passed, so the grid is reloaded and the entry
-            ' fields are cleared either way.
-            LoadGridDetails()
-            Init2()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try

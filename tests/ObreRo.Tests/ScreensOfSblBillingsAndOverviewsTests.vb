@@ -244,8 +244,9 @@ Public Class ScreensOfSblBillingsAndOverviewsTests
     End Sub
 
     ' PORTFOLIO > Bond Coupon Capitalization: Load lists the bond's coupon income events; a picked
-    ' event saved with no units is refused; with units and price it is capitalised (a transaction of
-    ' its amount joins the holding and the event shows capitalised); picked again it is reversed.
+    ' event saved with no units is refused and stays picked; with units and price it is capitalised
+    ' (a transaction of its amount joins the holding and the event shows capitalised); picked again
+    ' it is reversed.
     <Fact>
     Public Sub CouponCapitalizationCapitalisesAnIncomeEventAndReversesIt()
         SignIn()
@@ -254,7 +255,7 @@ Public Class ScreensOfSblBillingsAndOverviewsTests
             AppServer.Store.Insert("BoAAAPositionTrn", "qEventTrxID", bond & "BI" & i, "MasterBuyID", bond & "M", "qMasterID", bond & "M", "qFundCode", "FUND01", "qStockCode", bond, "qProductType", "BND", "qTrnCode", "BI", "AccDate", New Date(2026, 6, 30 - i), "SCNetProceed", 2500D * i, "SettFlag", "0", "qVoucherID", "")
         Next
         Dim _uc As New ObreRo.UCRPCouponCapitalization
-        Dim listed As List(Of String) = Nothing, refused As Boolean, capitalised As String = Nothing, reverseText As String = Nothing
+        Dim listed As List(Of String) = Nothing, refused As Boolean, keptEvent As String = Nothing, capitalised As String = Nothing, reverseText As String = Nothing
         OpenTab(_uc, "Bond Coupon Capitalization", Sub()
                                                        Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "GridControl1")
                                                        Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -265,6 +266,7 @@ Public Class ScreensOfSblBillingsAndOverviewsTests
                                                        DoubleClickGrid(grid)
                                                        Press(_uc, "BtnSave")
                                                        refused = Not AppServer.Store.Table("BoAAAPositionTrn").Select("qStockCode = '" & bond & "' AND qTrnCode = 'CAP'").Any()
+                                                       keptEvent = Find(Of DevExpress.XtraEditors.TextEdit)(_uc, "txtEventID").Text
                                                        gv.FocusedRowHandle = ListedIn(grid, "qEventTrxID").IndexOf(bond & "BI2")
                                                        DoubleClickGrid(grid)
                                                        Find(Of DevExpress.XtraEditors.TextEdit)(_uc, "TxtUnit").EditValue = "5000"
@@ -278,6 +280,7 @@ Public Class ScreensOfSblBillingsAndOverviewsTests
                                                    End Sub)
         Assert.Equal({bond & "BI1", bond & "BI2"}, listed.OrderBy(Function(x) x).ToArray())
         Assert.True(refused)
+        Assert.Equal(bond & "BI2", keptEvent)
         Assert.Equal("Reverse", reverseText)
         Dim cap As DataRow = AppServer.Store.Table("BoAAAPositionTrn").Select("qEventTrxID = '" & capitalised & "'").Single()
         Assert.Equal(5000D, CDec(cap("TranBuyCapital")))
