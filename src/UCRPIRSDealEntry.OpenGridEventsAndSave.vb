@@ -14,7 +14,7 @@ Partial Public Class UCRPIRSDealEntry
         e.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.NoAction
     End Sub
 
-    Private Sub gcIRSOpenView_KeyUp(sender As Object, e As KeyEventArgs) Handles gcIRSOpenView.KeyUp, gcIRSOpenView.KeyDown, gvCCIRS.KeyUp, gvCCIRS.KeyDown
+    Private Sub gcIRSOpenView_KeyUp(sender As Object, e As KeyEventArgs) Handles gcIRSOpenView.KeyDown, gvCCIRS.KeyDown
         Try
             Dim v_iRowCount As Integer
             ' The handler dispatches on the view's Name property, so renaming either grid view in

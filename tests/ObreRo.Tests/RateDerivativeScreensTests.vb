@@ -100,4 +100,23 @@ Public Class RateDerivativeScreensTests
         Assert.Single(saved)
     End Sub
 
+    ' PORTFOLIO > Interest Rate Swap Deal Entry, Open: one press of Delete (key down, then key up) in the
+    ' allocation grid removes the focused fund's row only.
+    <Fact>
+    Public Sub IrsDealEntryDeleteKeyRemovesOnlyTheFocusedRow()
+        SignIn()
+        Dim uc As New UCRPIRSDealEntry
+        Dim left As String() = Nothing
+        OpenTab(uc, "IRS Deal Entry", Sub()
+                                          Dim dt As DataTable = Allocate(uc.gcIRS, "FUND01", 100000.0, "FUND02", 200000.0, "FUND03", 300000.0)
+                                          uc.gcIRSOpenView.FocusedRowHandle = 0
+                                          Dim table As DataGridView = uc.gcIRS.Controls.OfType(Of DataGridView)().First()
+                                          For Each keyEvent As String In {"OnKeyDown", "OnKeyUp"}
+                                              GetType(Control).GetMethod(keyEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {New KeyEventArgs(Keys.Delete)})
+                                          Next
+                                          left = dt.Select().Select(Function(r) CStr(r("qFundCode"))).ToArray()
+                                      End Sub)
+        Assert.Equal({"FUND02", "FUND03"}, left)
+    End Sub
+
 End Class
