@@ -107,10 +107,9 @@ Partial Public Class FormFundAMLA
                 DT(0).ControlPLP = CmbPLPCP.EditValue.ToString
                 DT(0).ControlPT = CmbPTCP.EditValue.ToString
                 DT(0).ControlPLA = CmbPLACP.EditValue.ToString
-                ' TaxDeclare takes the value from CmbTaxDeclareCPR and TaxDeclareCP takes it from
-                ' CmbTaxDeclare.
+                ' TaxDeclare takes the value from CmbTaxDeclareCPR. TaxDeclareCP, the control
+                ' person's declaration, keeps its stored value: the corporate tab has none.
                 DT(0).TaxDeclare = _taxCPR
-                DT(0).TaxDeclareCP = _tax
                 DT(0).RelevantLegalName = TxtLegalNameCP.EditValue.ToString
                 DT(0).qControlPersonCode = CmbControlPersonCode.EditValue.ToString
                 Call SDFTranService.UpdateAmla(DT)

@@ -189,7 +189,8 @@ Public Class JobsFundAmlaImportAndPaymentTests
 
     ' Fund AMLA, New of a corporate client alone (an Active NFE): the tax row typed on the corporate page after
     ' its Search is stored under the client; a row its Edit adds by the Insert key before Search is stored
-    ' beside it, Edit's Search there shows both, and a row added after that Search is stored once.
+    ' beside it, Edit's Search there shows both, and a row added after that Search is stored once. The
+    ' Edits' saves keep the record's control person declaration (N/A: it has none).
     <Fact>
     Public Sub FundAmlaStoresACorporateClientsTaxRow()
         SignIn()
@@ -236,6 +237,7 @@ Public Class JobsFundAmlaImportAndPaymentTests
             Assert.Equal({"JP|J7|N/A", "DE|D1|N/A"}, inserted)
             Assert.Equal({"J7", "D1"}, shown)
             Assert.Equal({"JP|J7|N/A", "DE|D1|N/A", "GB|G2|N/A"}, TaxRowsOf("C0002"))
+            Assert.Equal("N/A", AppServer.Store.Table("aaAAAAMLAsdf").Select("qFundCode = 'FUND01'")(0)("TaxDeclareCP"))
         Finally
             AppServer.Store.Delete("aaAAAAMLAsdf", "qFundCode", "FUND01")
             AppServer.Store.Delete("aaAAATaxPayerSdf", "qClientCode", "C0002")
