@@ -42,16 +42,16 @@ Public Class FormFundAnalyticsChart
         Dim series1 As Series = New Series("T1", ViewType.Bar)
         Dim series2 As Series = New Series("T2", ViewType.Bar)
 
-        ' Scales the fractions to percentages in place, e.g. 0.125 becomes 12.5. This table is the
-        ' caller's own object, so the caller sees the change, and every further call multiplies by
-        ' 100 again.
-        For rr = 0 To DT.Rows.Count - 1
-            DT(rr)("PercMVNAV") = DT(rr)("PercMVNAV") * 100
-            DT(rr)("T1") = DT(rr)("T1") * 100
-            DT(rr)("T2") = DT(rr)("T2") * 100
+        ' Scales the fractions to percentages in a copy, e.g. 0.125 becomes 12.5, so the caller's
+        ' table keeps its fractions and every call charts the same percentages.
+        Dim dtChart As DataTable = DT.Copy
+        For rr = 0 To dtChart.Rows.Count - 1
+            dtChart(rr)("PercMVNAV") = dtChart(rr)("PercMVNAV") * 100
+            dtChart(rr)("T1") = dtChart(rr)("T1") * 100
+            dtChart(rr)("T2") = dtChart(rr)("T2") * 100
         Next
 
-        ccFA.DataSource = DT
+        ccFA.DataSource = dtChart
 
         series.ArgumentDataMember = sItemName
         series.ValueDataMembers(0) = "PercMVNAV"

@@ -192,6 +192,31 @@ Public Class ScreensOfReasonableChecksAndAuditLogsTests
         Assert.Equal(4.29, CDbl(changed("MDuration")), 2)
     End Sub
 
+    ' Fund Analytics' chart window, given a fund's weights as fractions: it charts them as percentages,
+    ' the same when the chart is built again, and the caller's table keeps its fractions.
+    <Fact>
+    Public Sub FundAnalyticsChartShowsThePercentagesOnceAndLeavesTheCallersFractions()
+        Dim weights As New DataTable
+        weights.Columns.Add("Sector", GetType(String))
+        For Each column As String In {"PercMVNAV", "T1", "T2"}
+            weights.Columns.Add(column, GetType(Double))
+        Next
+        weights.Rows.Add("Banks", 0.125, 0.1, 0.2)
+        Dim chart As New ObreRo.FormFundAnalyticsChart
+        chart.SetDatatable(weights, "Sector", "Sector Weights")
+        Dim charted As New List(Of Double())
+        OpenDialog(chart, Sub()
+                              For built As Integer = 1 To 2
+                                  Dim row As DataRow = CType(Find(Of DevExpress.XtraCharts.ChartControl)(chart, "ccFA").DataSource, DataTable).Rows(0)
+                                  charted.Add({CDbl(row("PercMVNAV")), CDbl(row("T1")), CDbl(row("T2"))})
+                                  chart.CreateChart()
+                              Next
+                          End Sub)
+        Assert.Equal({12.5, 10.0, 20.0}, charted(0))
+        Assert.Equal(charted(0), charted(1))
+        Assert.Equal(0.125, CDbl(weights.Rows(0)("PercMVNAV")))
+    End Sub
+
     ' PORTFOLIO > Bond Analytics, Optimise: target percentages keyed in the category grid that do not
     ' add up to 100% are refused.
     <Fact>
