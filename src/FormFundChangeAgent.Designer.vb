@@ -297,7 +297,7 @@ Partial Class FormFundChangeAgent
         '
         Me.rgAccType.Location = New System.Drawing.Point(167, 63)
         Me.rgAccType.Name = "rgAccType"
-        Me.rgAccType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Single Account"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Jount Account")})
+        Me.rgAccType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("SINGLE", "Single Account"), New DevExpress.XtraEditors.Controls.RadioGroupItem("JOINT", "Jount Account")})
         Me.rgAccType.Size = New System.Drawing.Size(327, 33)
         Me.rgAccType.TabIndex = 2
         '
