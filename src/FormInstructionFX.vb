@@ -383,9 +383,6 @@ Public Class FormInstructionFX
 
                 FendarenServices.RadarPortFolioService.UpdateFoAAAInstructionTrn(dtInsTrn)
                 MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                'Notify PCM
-
-                SendMail(strEmail, strSub, strBody)
                 Me.Close()
             End If
         Catch ex As Exception

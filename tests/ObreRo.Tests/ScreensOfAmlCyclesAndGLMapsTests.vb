@@ -286,6 +286,37 @@ Public Class ScreensOfAmlCyclesAndGLMapsTests
         Assert.Equal("Sent", CStr(saved("Email_Status")))
     End Sub
 
+    ' New FX instruction: Save of a bank buy of USD/MYR for FUND01 stores it pending, mail sent, and mails
+    ' the representative (AYUSOF) its order once, through the server's mail service.
+    <Fact>
+    Public Sub FxInstructionSaveStoresTheOrderAndMailsTheRepresentativeOnce()
+        SignIn()
+        Dim outbox As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppServerFiles", "Outbox")
+        IO.Directory.CreateDirectory(outbox)
+        Dim before As String() = IO.Directory.GetFiles(outbox, "*.eml")
+        Dim remark As String = "FX" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim f As New FormInstructionFX
+        OpenDialog(f, Sub()
+                          PickFromList(f, "CmbPCM", "AYUSOF")
+                          PickFromList(f, "CmbClientCode", "FUND01")
+                          PickFromList(f, "CmbCurrencyPair", "USD/MYR")
+                          Find(Of ComboBoxEdit)(f, "CmbTranType1").SelectedIndex = 0
+                          Find(Of ComboBoxEdit)(f, "cmbSettleType").SelectedIndex = 2
+                          Find(Of TextEdit)(f, "TxtRetailAmt1").EditValue = "1000"
+                          Find(Of TextEdit)(f, "TxtRetailAmt2").EditValue = "4250"
+                          Find(Of TextEdit)(f, "TxtRetailExchangeRate").EditValue = "4.25"
+                          Find(Of MemoEdit)(f, "mmRemark").Text = remark
+                          Press(f, "BtnSave")
+                      End Sub)
+        Dim saved As DataRow = Assert.Single(AppServer.Store.Table("FoAAAInstructionTrn").Select("Remark = '" & remark & "'"))
+        Assert.Equal("PENDING|Sent|USD|MYR", String.Join("|", saved("Status"), saved("Email_Status"), saved("FX_BuyCur"), saved("FX_SellCur")))
+        Dim mails = Function() IO.Directory.GetFiles(outbox, "*.eml").Except(before).Select(AddressOf IO.File.ReadAllText).Where(Function(m) m.Contains("Subject: AYUSOF - FX - Order Received")).ToList()
+        ReportScreensTests.WaitUntil(Function() mails().Any())
+        ' A second mail, were one sent, would be on its way by now.
+        Threading.Thread.Sleep(2000)
+        Assert.Contains("To: aminah@example.com", Assert.Single(mails()))
+    End Sub
+
     ' PORTFOLIO > BlackOut Veto List Upload: the dialog shows the list's path from the settings;
     ' Upload has the server import it, says so and closes.
     <Fact>
