@@ -82,9 +82,9 @@ Partial Public Class UcRCBoCashPlacement
             cmbCPCode.BestFit()
             grdCshTrn.RepositoryItems.Add(cmbCPCode)
 
-            ' Only funds with ShadowFlag 0 that fn_GetFundListByUser returns for the given user
+            ' Only funds with ShadowFlag 0 that fn_GetFundListByUser returns for the current user
             ' are offered.
-            cmbFund.DataSource = FendarenServices.UtilityService.GetDynamicData("SELECT FundName, qFundCode FROM aaAAAFundSdf WHERE ShadowFlag = 0 AND qFundCode IN (SELECT qFundCode FROM dbo.fn_GetFundListByUser('admin'))")
+            cmbFund.DataSource = FendarenServices.UtilityService.GetDynamicData("SELECT FundName, qFundCode FROM aaAAAFundSdf WHERE ShadowFlag = 0 AND qFundCode IN (SELECT qFundCode FROM dbo.fn_GetFundListByUser('" & Replace(SecurityManager.CurrentUser.U_ID, "'", "''") & "'))")
             cmbFund.DisplayMember = "FundName"
             cmbFund.ValueMember = "qFundCode"
             cmbFund.PopupWidth = "400"
