@@ -173,7 +173,11 @@ Partial Public Class UCRCBoCashDealEntry
         ' Profit is amount minus paid amount. For example, 1,000,000 - 985,000 gives 15,000.
         ' Writing txtInterestReceived raises its handler, which rounds the result to the
         ' settlement currency when one is chosen.
-        Me.txtInterestReceived.Text = CDbl(Me.txtAmount.EditValue) - CDbl(Me.tePaidAmount.EditValue)
+        Try
+            Me.txtInterestReceived.Text = CDbl(Me.txtAmount.EditValue) - CDbl(Me.tePaidAmount.EditValue)
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
     End Sub
 
     Private Sub btnSellBA_Click(sender As Object, e As EventArgs) Handles btnSellBA.Click
