@@ -96,9 +96,9 @@ Partial Public Class UCRCBoReverseRepoList
 
     Sub InitialSetting()
 
-        ' Uses a cash cycle of zero until a fund is picked; the fund and mode handlers recompute
-        ' it with the real cycle.
-        dtBoBizDate = UtilityService.GetBoBizDate(0, 0)
+        ' Uses the chosen fund's cash cycle, or a cycle of zero until a fund is picked; the mode,
+        ' counterparty and currency handlers recompute it with the security code once it is known.
+        dtBoBizDate = UtilityService.GetBoBizDate(If(cmbFundCode.Text <> "", UtilityService.GetCashCycle(cmbFundCode.Text, ""), 0), 0)
 
         ' Placement is locked to the business date unless back-dated placement is ticked, and
         ' MaxValue keeps later dates out.
@@ -362,8 +362,8 @@ Partial Public Class UCRCBoReverseRepoList
     Private Sub rgRROD_EditValueChanged(sender As Object, e As EventArgs) Handles rgRROD.EditValueChanged
         If lblEditMode.Text = "" Then
             If cmbFundCode.EditValue <> "" And rgRROD.EditValue = "REPO" Then
-                ' Reset first, then fill the grid, so the REPO grid starts from default dates and
-                ' blank fields.
+                ' Reset first, then fill the grid, so the REPO grid starts from the fund's cycle
+                ' dates and blank fields.
                 InitialSetting()
                 gvRR.Columns.Clear()
                 FillGrid()

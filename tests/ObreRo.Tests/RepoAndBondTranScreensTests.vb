@@ -184,4 +184,39 @@ Public Class RepoAndBondTranScreensTests
         Assert.Equal(15, Messages.Count)
     End Sub
 
+    ' A fund on the second cycle (FundCycle 1, business date 20 Nov 2026) picked under Reverse Repo and
+    ' then switched to Repo (the mode is open again once an edit is cancelled) keeps its cycle's dates.
+    <Fact>
+    Public Sub ReverseRepoSwitchedToRepoKeepsTheDatesOfTheFundsCycle()
+        SignIn()
+        Dim funds As DataTable = AppServer.Store.Table("aaAAAFundSdf")
+        Dim previous As Object = If(funds.Columns.Contains("FundCycle"), funds.Select().First(Function(r) AppServer.Store.Same(r("qFundCode"), "FUND05"))("FundCycle"), DBNull.Value)
+        Dim added As Boolean = Not funds.Columns.Contains("FundCycle")
+        Dim cycleHeld As Boolean = AppServer.Store.Find("qCycle", "_aaAAACycleSdf", "qCycle", 1) IsNot Nothing
+        Dim bizDateBefore As String = AppServer.Store.Find("BoBizDate", "_aaAAACycleSdf", "qCycle", 1)
+        Dim placement, valueDate As Date, listed As List(Of String) = Nothing
+        AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "FundCycle", 1)
+        AppServer.SdfStore.Upsert("_aaAAACycleSdf", 1, "qCycle", 1, "BoBizDate", New Date(2026, 11, 20))
+        Try
+            Dim _uc As New ObreRo.UCRCBoReverseRepoList
+            OpenTab(_uc, "Reverse Repo Screen", Sub()
+                                                    Dim mode = Find(Of DevExpress.XtraEditors.RadioGroup)(_uc, "rgRROD")
+                                                    mode.EditValue = "REVERSEREPO"
+                                                    Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND05")
+                                                    mode.EditValue = "REPO"
+                                                    placement = Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "dePlacementDate").DateTime
+                                                    valueDate = Find(Of DevExpress.XtraEditors.DateEdit)(_uc, "deValueDate").DateTime
+                                                    listed = ListedIn(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcRR"), "qMasterID")
+                                                End Sub)
+        Finally
+            AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "FundCycle", previous)
+            AppServer.SdfStore.Upsert("_aaAAACycleSdf", 1, "qCycle", 1, "BoBizDate", If(String.IsNullOrEmpty(bizDateBefore), CObj(DBNull.Value), bizDateBefore))
+            If added Then funds.Columns.Remove("FundCycle")
+            If Not cycleHeld Then AppServer.Store.Delete("_aaAAACycleSdf", "qCycle", 1)
+        End Try
+        Assert.Equal(New Date(2026, 11, 20), placement)
+        Assert.Equal(New Date(2026, 11, 20), valueDate)
+        Assert.Contains("RRB0000501", listed)
+    End Sub
+
 End Class
