@@ -339,7 +339,9 @@ Public Class UCRPCashCurrencyTransfer
                 getPaymentEntity()
             End If
             v_sPaymentEntity = "%" & v_sPaymentEntity & "%"
-            Dim dt As New dsSDFAccounting.paaAAABankAccSdfLookupByPaymentEntityDataTable
+            Dim dt As dsSDFAccounting.paaAAABankAccSdfLookupByPaymentEntityDataTable
+            ' With no separate "payment entity for", the fund pattern is passed for both.
+            dt = FendarenServices.SDFAccoutingService.GetBankAccLookupByPaymentEntity(v_sBankCode, v_sPaymentEntity, v_sPaymentEntity, v_sTop)
             If dt.Rows.Count > 0 Then
                 v_ObjCtrl.Properties.Columns.Clear()
                 v_ObjCtrl.Properties.Columns.Add(New LookUpColumnInfo("qCPCode", 100, "Counter Party"))

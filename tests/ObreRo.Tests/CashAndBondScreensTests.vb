@@ -383,6 +383,33 @@ Public Class CashAndBondScreensTests
         Assert.Equal("FUND05", Convert.ToString(legs(0)("qFundCode")))
     End Sub
 
+    ' With the PaymentEntity company setting "FUND", a bank typed in the institution box looks up the
+    ' accounts whose payment entity is the fund's, and lists them.
+    <Fact>
+    Public Sub CashCurrencyTransferLooksUpTheFundsAccountsOfATypedBankByFund()
+        SignIn()
+        Dim uc As New ObreRo.UCRPCashCurrencyTransfer
+        Dim listed As List(Of String) = Nothing
+        AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "PaymentEntityLoc", "PE5", "PaymentEntityFor", "PE5")
+        AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "PaymentEntity", "S_Value", "FUND")
+        AppServer.Store.Insert("aaAAABankAccountSdf", "qBankAccNo", "S21-FUND05-01", "qCPCode", "S21BANK", "PaymentEntity", "FUND05", "qCurrencyCode", "MYR")
+        Try
+            OpenTab(uc, "Currency Transfer", Sub()
+                                                 Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
+                                                 ' The bank typed and left, as a user does (a value the list lacks goes to ProcessNewValue).
+                                                 Dim fi = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFI")
+                                                 fi.Controls.OfType(Of ComboBox)().First().Text = "S21BANK"
+                                                 GetType(DevExpress.XtraEditors.LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fi, Nothing)
+                                                 Dim accounts = TryCast(fi.Properties.DataSource, DataTable)
+                                                 listed = If(accounts Is Nothing, New List(Of String), accounts.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToList())
+                                             End Sub)
+        Finally
+            AppServer.Store.Delete("aaAAABankAccountSdf", "qBankAccNo", "S21-FUND05-01")
+            AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "PaymentEntity", "S_Value", "")
+        End Try
+        Assert.Contains("S21-FUND05-01", listed)
+    End Sub
+
     ' PORTFOLIO > Cash Capital Transaction: a row without a fund is refused; an injection of 10,000
     ' (its foreign proceed worked out at the rate shown: 1 in the fund's own currency, the inverse of
     ' the stored USD/MYR rate for dollars) and a withdrawal of 2,500 to income are listed with their
