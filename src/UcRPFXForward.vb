@@ -301,7 +301,9 @@ Public Class UcRPFXForward
                 Call getPaymentEntity()
             End If
             v_sPaymentEntity = "%" & v_sPaymentEntity & "%"
-            Dim SdfRows As New RS_SDFAccounting.dsSDFAccounting.paaAAABankAccSdfLookupByPaymentEntityDataTable
+            Dim SdfRows As RS_SDFAccounting.dsSDFAccounting.paaAAABankAccSdfLookupByPaymentEntityDataTable
+            ' With no separate "payment entity for", the fund pattern is passed for both.
+            SdfRows = FendarenServices.SDFAccoutingService.GetBankAccLookupByPaymentEntity(v_sBankCode, v_sPaymentEntity, v_sPaymentEntity, v_sTop)
             If SdfRows.Rows.Count > 0 Then
                 v_ObjCtrl.Properties.Columns.Clear()
                 v_ObjCtrl.Properties.Columns.Add(New LookUpColumnInfo("qCPCode", 100, "Counter Party"))

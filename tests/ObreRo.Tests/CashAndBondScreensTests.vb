@@ -384,12 +384,12 @@ Public Class CashAndBondScreensTests
     End Sub
 
     ' With the PaymentEntity company setting "FUND", a bank typed in the institution box looks up the
-    ' accounts whose payment entity is the fund's, and lists them.
+    ' accounts whose payment entity is the fund's, and lists them; so does the FX forward screen.
     <Fact>
     Public Sub CashCurrencyTransferLooksUpTheFundsAccountsOfATypedBankByFund()
         SignIn()
         Dim uc As New ObreRo.UCRPCashCurrencyTransfer
-        Dim listed As List(Of String) = Nothing
+        Dim listed As List(Of String) = Nothing, listedOnForward As List(Of String) = Nothing
         AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "PaymentEntityLoc", "PE5", "PaymentEntityFor", "PE5")
         AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "PaymentEntity", "S_Value", "FUND")
         AppServer.Store.Insert("aaAAABankAccountSdf", "qBankAccNo", "S21-FUND05-01", "qCPCode", "S21BANK", "PaymentEntity", "FUND05", "qCurrencyCode", "MYR")
@@ -403,11 +403,22 @@ Public Class CashAndBondScreensTests
                                                  Dim accounts = TryCast(fi.Properties.DataSource, DataTable)
                                                  listed = If(accounts Is Nothing, New List(Of String), accounts.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToList())
                                              End Sub)
+            ' The FX forward screen looks the typed bank up the same way.
+            Dim forward As New ObreRo.UcRPFXForward
+            OpenTab(forward, "FX Forward", Sub()
+                                               Find(Of FendarenControls.FendarenLookUpEdit)(forward, "cmbFundCode").SetMyValue("FUND05")
+                                               Dim fi = Find(Of FendarenControls.FendarenLookUpEdit)(forward, "cmbFI")
+                                               fi.Controls.OfType(Of ComboBox)().First().Text = "S21BANK"
+                                               GetType(DevExpress.XtraEditors.LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fi, Nothing)
+                                               Dim accounts = TryCast(fi.Properties.DataSource, DataTable)
+                                               listedOnForward = If(accounts Is Nothing, New List(Of String), accounts.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToList())
+                                           End Sub)
         Finally
             AppServer.Store.Delete("aaAAABankAccountSdf", "qBankAccNo", "S21-FUND05-01")
             AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "PaymentEntity", "S_Value", "")
         End Try
         Assert.Contains("S21-FUND05-01", listed)
+        Assert.Contains("S21-FUND05-01", listedOnForward)
     End Sub
 
     ' PORTFOLIO > Cash Capital Transaction: a row without a fund is refused; an injection of 10,000
