@@ -308,13 +308,18 @@ Public Class ScreensOfAmlCyclesAndGLMapsTests
                           Find(Of MemoEdit)(f, "mmRemark").Text = remark
                           Press(f, "BtnSave")
                       End Sub)
-        Dim saved As DataRow = Assert.Single(AppServer.Store.Table("FoAAAInstructionTrn").Select("Remark = '" & remark & "'"))
-        Assert.Equal("PENDING|Sent|USD|MYR", String.Join("|", saved("Status"), saved("Email_Status"), saved("FX_BuyCur"), saved("FX_SellCur")))
-        Dim mails = Function() IO.Directory.GetFiles(outbox, "*.eml").Except(before).Select(AddressOf IO.File.ReadAllText).Where(Function(m) m.Contains("Subject: AYUSOF - FX - Order Received")).ToList()
-        ReportScreensTests.WaitUntil(Function() mails().Any())
-        ' A second mail, were one sent, would be on its way by now.
-        Threading.Thread.Sleep(2000)
-        Assert.Contains("To: aminah@example.com", Assert.Single(mails()))
+        Try
+            Dim saved As DataRow = Assert.Single(AppServer.Store.Table("FoAAAInstructionTrn").Select("Remark = '" & remark & "'"))
+            Assert.Equal("PENDING|Sent|USD|MYR", String.Join("|", saved("Status"), saved("Email_Status"), saved("FX_BuyCur"), saved("FX_SellCur")))
+            Dim mails = Function() IO.Directory.GetFiles(outbox, "*.eml").Except(before).Select(AddressOf IO.File.ReadAllText).Where(Function(m) m.Contains("Subject: AYUSOF - FX - Order Received")).ToList()
+            ReportScreensTests.WaitUntil(Function() mails().Any())
+            ' A second mail, were one sent, would be on its way by now.
+            Threading.Thread.Sleep(2000)
+            Assert.Contains("To: aminah@example.com", Assert.Single(mails()))
+        Finally
+            ' The other tests' instruction lists don't expect an FX order, which has no security or units.
+            AppServer.Store.Delete("FoAAAInstructionTrn", "Remark", remark)
+        End Try
     End Sub
 
     ' PORTFOLIO > BlackOut Veto List Upload: the dialog shows the list's path from the settings;
