@@ -388,31 +388,24 @@ Public Class CashAndBondScreensTests
     <Fact>
     Public Sub CashCurrencyTransferLooksUpTheFundsAccountsOfATypedBankByFund()
         SignIn()
-        Dim uc As New ObreRo.UCRPCashCurrencyTransfer
         Dim listed As List(Of String) = Nothing, listedOnForward As List(Of String) = Nothing
+        ' The bank typed and left on the screen, as a user does (a value the list lacks goes to ProcessNewValue).
+        Dim accountsOfTypedBank = Function(screen As Control) As List(Of String)
+                                      Find(Of FendarenControls.FendarenLookUpEdit)(screen, "cmbFundCode").SetMyValue("FUND05")
+                                      Dim fi = Find(Of FendarenControls.FendarenLookUpEdit)(screen, "cmbFI")
+                                      fi.Controls.OfType(Of ComboBox)().First().Text = "S21BANK"
+                                      GetType(DevExpress.XtraEditors.LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fi, Nothing)
+                                      Dim accounts = TryCast(fi.Properties.DataSource, DataTable)
+                                      Return If(accounts Is Nothing, New List(Of String), accounts.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToList())
+                                  End Function
         AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "PaymentEntityLoc", "PE5", "PaymentEntityFor", "PE5")
         AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "PaymentEntity", "S_Value", "FUND")
         AppServer.Store.Insert("aaAAABankAccountSdf", "qBankAccNo", "S21-FUND05-01", "qCPCode", "S21BANK", "PaymentEntity", "FUND05", "qCurrencyCode", "MYR")
         Try
-            OpenTab(uc, "Currency Transfer", Sub()
-                                                 Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND05")
-                                                 ' The bank typed and left, as a user does (a value the list lacks goes to ProcessNewValue).
-                                                 Dim fi = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFI")
-                                                 fi.Controls.OfType(Of ComboBox)().First().Text = "S21BANK"
-                                                 GetType(DevExpress.XtraEditors.LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fi, Nothing)
-                                                 Dim accounts = TryCast(fi.Properties.DataSource, DataTable)
-                                                 listed = If(accounts Is Nothing, New List(Of String), accounts.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToList())
-                                             End Sub)
-            ' The FX forward screen looks the typed bank up the same way.
+            Dim uc As New ObreRo.UCRPCashCurrencyTransfer
+            OpenTab(uc, "Currency Transfer", Sub() listed = accountsOfTypedBank(uc))
             Dim forward As New ObreRo.UcRPFXForward
-            OpenTab(forward, "FX Forward", Sub()
-                                               Find(Of FendarenControls.FendarenLookUpEdit)(forward, "cmbFundCode").SetMyValue("FUND05")
-                                               Dim fi = Find(Of FendarenControls.FendarenLookUpEdit)(forward, "cmbFI")
-                                               fi.Controls.OfType(Of ComboBox)().First().Text = "S21BANK"
-                                               GetType(DevExpress.XtraEditors.LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fi, Nothing)
-                                               Dim accounts = TryCast(fi.Properties.DataSource, DataTable)
-                                               listedOnForward = If(accounts Is Nothing, New List(Of String), accounts.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qBankAccNo"))).ToList())
-                                           End Sub)
+            OpenTab(forward, "FX Forward", Sub() listedOnForward = accountsOfTypedBank(forward))
         Finally
             AppServer.Store.Delete("aaAAABankAccountSdf", "qBankAccNo", "S21-FUND05-01")
             AppServer.SdfStore.Upsert("_Setting", 1, "S_Name", "PaymentEntity", "S_Value", "")
