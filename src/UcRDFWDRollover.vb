@@ -227,12 +227,13 @@ Public Class UcRDFWDRollover
             End If
         Next
 
-        ' The filter stays on the table's default view. ToTable copies only the selected rows for
-        ' the service call.
+        ' ToTable copies only the selected rows for the service call. The filter is then taken off
+        ' the bound view, so the grid keeps every row and row handles still match table indexes.
         DTFWDRoll.DefaultView.RowFilter = "Select = True"
 
         Dim DT As New DataTable
         DT = DTFWDRoll.DefaultView.ToTable
+        DTFWDRoll.DefaultView.RowFilter = ""
 
         If DT.Rows.Count > 0 Then
             If FendarenServices.RadarDerivativeService.UpdFWDMaturityAmt(DT) Then
@@ -288,6 +289,7 @@ Public Class UcRDFWDRollover
 
         Dim DT As New DataTable
         DT = DTFWDRoll.DefaultView.ToTable
+        DTFWDRoll.DefaultView.RowFilter = ""
 
         If DT.Rows.Count > 0 Then
             ' On success the screen is reset. On a False result no message is shown.

@@ -243,6 +243,39 @@ Public Class ScreensOfSblBillingsAndOverviewsTests
         Assert.Equal(0D, stored(id & "1"))
     End Sub
 
+    ' DERIVATIVE > Currency Forward Rollover: Save Order and Update Settlement pressed with no forward
+    ' ticked send nothing, and the grid still lists every forward of the fund.
+    <Fact>
+    Public Sub FwdRolloverKeepsEveryForwardListedWhenNothingIsTicked()
+        SignIn()
+        Dim id As String = "FW" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        For Each i As Integer In {1, 2}
+            AppServer.Store.Insert("pGetCurFWDMaturityList", "qCurTrnID", id & i, "qCycle", "0", "qFundCode", "FUND04", "qStockCode", "USDMYR7", "qMasterID", id & "M" & i, "ExMaturityDate", New Date(2027, 1, 15), "MaturityDate", New Date(2027, 1, 15), "UnitFaceValue", 1000000D, "OrderAmt", 1000000D, "fTranRefPrice", 1.2D, "TranPrice", 0D, "SCNetProceed", 0D, "iCalcMethod", "1", "SettFlag", "0", "Uploaded", "F")
+        Next
+        Dim listed As Integer, afterSave As Integer, afterUpdate As Integer
+        Try
+            Dim _uc As New ObreRo.UcRDFWDRollover
+            OpenTab(_uc, "Currency Forward Rollover", Sub()
+                                                          Dim gv = CType(Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcFWDRoll").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                          Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbCycle").SetMyValue("0")
+                                                          Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND04")
+                                                          Press(_uc, "btnDLMaturity")
+                                                          listed = gv.RowCount
+                                                          Press(_uc, "btnSaveOrder")
+                                                          afterSave = gv.RowCount
+                                                          Press(_uc, "btnUpdSettleAmt")
+                                                          afterUpdate = gv.RowCount
+                                                      End Sub)
+        Finally
+            For Each i As Integer In {1, 2}
+                AppServer.Store.Delete("pGetCurFWDMaturityList", "qCurTrnID", id & i)
+            Next
+        End Try
+        Assert.Empty(Messages)
+        Assert.True(listed >= 2)
+        Assert.Equal({listed, listed}, {afterSave, afterUpdate})
+    End Sub
+
     ' PORTFOLIO > Bond Coupon Capitalization: Load lists the bond's coupon income events; a picked
     ' event saved with no units is refused and stays picked; with units and price it is capitalised
     ' (a transaction of its amount joins the holding and the event shows capitalised); picked again
