@@ -207,10 +207,11 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
                     Dim dr As DataRow = dtCapital.NewRow
 
-                    ' A, B, C, E and F are required. G and H may be blank.
+                    ' A to F are required (D may hold 0, so only a blank D is refused). G and H may be blank.
                     If xlWorkSheet.Range("A" & CStr(i)).Value = Nothing OrElse
                         xlWorkSheet.Range("B" & CStr(i)).Value = Nothing OrElse
                         xlWorkSheet.Range("C" & CStr(i)).Value = Nothing OrElse
+                        xlWorkSheet.Range("D" & CStr(i)).Value Is Nothing OrElse
                         xlWorkSheet.Range("E" & CStr(i)).Value = Nothing OrElse
                         xlWorkSheet.Range("F" & CStr(i)).Value = Nothing Then
 

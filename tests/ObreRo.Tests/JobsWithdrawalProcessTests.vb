@@ -58,4 +58,40 @@ Public Class JobsWithdrawalProcessTests
         Assert.Equal({"A", "A"}, store.Select("qBatchID = 'WDB0001'").Select(Function(r) Convert.ToString(r("Status"))).ToArray())
     End Sub
 
+    ' PORTFOLIO > Cash > Withdrawal Process, Batch Upload: a FULL row with amount 0 is imported, and the next
+    ' row, its amount (column D) left blank, is reported as an empty value at its row.
+    <Fact>
+    Public Sub WithdrawalBatchUploadReportsABlankAmount()
+        SignIn()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "wg-withdrawal-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".xlsx")
+        Using book As New ClosedXML.Excel.XLWorkbook()
+            Dim sheet = book.AddWorksheet("WITHDRAWAL")
+            Dim header As String() = {"FundCode", "RequestDate", "SettleCurrency", "Amount", "Type", "PaymentCurrency", "Remark", "InactiveFundAfterFullWithdrawal"}
+            For c As Integer = 0 To header.Length - 1
+                sheet.Cell(1, c + 1).Value = header(c)
+            Next
+            For r As Integer = 2 To 3
+                sheet.Cell(r, 1).Value = "FUND01"
+                sheet.Cell(r, 2).Value = New Date(2026, 12, 7)
+                sheet.Cell(r, 3).Value = "MYR"
+                sheet.Cell(r, 5).Value = "FULL"
+                sheet.Cell(r, 6).Value = "MYR"
+            Next
+            sheet.Cell(2, 4).Value = 0
+            book.SaveAs(path)
+        End Using
+        Dim UC As New UCRPIPAMWithdrawalProcess
+        Dim imported As List(Of String) = Nothing, shown As String() = Nothing
+        OpenTab(UC, "Withdrawal Process",
+                Sub()
+                    ChooseFile(path)
+                    Press(UC, "btnBatchUpload")
+                    shown = Messages.ToArray()
+                    imported = ListedIn(Find(Of GridControl)(UC, "gcCapital"), "qFundCode")
+                End Sub)
+        IO.File.Delete(path)
+        Assert.Contains("Column A-H: Empty value found at Row 3. " & vbNewLine & "Please check again.", shown)
+        Assert.Equal({"FUND01"}, imported)
+    End Sub
+
 End Class
