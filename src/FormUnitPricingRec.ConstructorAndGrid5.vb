@@ -86,15 +86,14 @@ Partial Public Class FormUnitPricingRec
     End Sub
 
     ''' <summary>
-    ''' Only the Value column stays editable; an editor opened on any other column is set to
-    ''' read-only.
+    ''' Only the Value column stays editable; no editor opens on any other column.
     ''' </summary>
     Private Sub GridView5_ShowingEditor(sender As Object, e As CancelEventArgs) Handles GridView5.ShowingEditor
         Try
             Dim view As GridView = CType(sender, GridView)
             If view.FocusedColumn.FieldName <> "Value" Then
                 Dim row = view.GetRow(view.FocusedRowHandle)
-                view.ActiveEditor.Properties.ReadOnly = True
+                e.Cancel = True
             End If
 
         Catch ex As Exception
