@@ -204,24 +204,24 @@ Partial Public Class UCRCBoCashDealEntry
 
     ''' <summary>
     ''' Handles completion of a save or a reversal. On success it shows whichever messages are
-    ''' pending and resets the form. On failure it unlocks the screen before raising the error.
+    ''' pending, resetting the form after each. On failure it unlocks the screen before raising the error.
     ''' </summary>
     Public Sub RollingCompleted(sender As Object, R As AsyncCompletedEventArgs)
         Try
             If R.Error Is Nothing Then
+                ' The form is reset only for a message that was pending on this control, so a
+                ' completion raised for another screen leaves the entries being typed here.
                 If bCompleted = False Then
                     MessageBox.Show(StrMsgSave, StrMsgSuccessful, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                    Init()
                 End If
-                ' Init runs even when no message was pending, so any completion clears the form.
-                Init()
                 bCompleted = True
 
                 If bReverseCompleted = False Then
                     MessageBox.Show(StrMsgReverse, StrMsgSuccessful, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                    ' If both flags were False, both messages appear, one after the other.
+                    Init()
                 End If
-                ' The form is reset a second time. If both flags were False, both messages appear,
-                ' one after the other.
-                Init()
                 bReverseCompleted = True
 
             Else

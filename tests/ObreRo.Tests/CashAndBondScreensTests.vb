@@ -606,4 +606,34 @@ Public Class CashAndBondScreensTests
         Assert.Equal("1000000 " & remark, kept)
         Assert.DoesNotContain(StoreRows("BoCshEventTrn"), Function(r) Convert.ToString(r("Remarks")) = remark)
     End Sub
+
+    ' PORTFOLIO > Cash Deal Entry: a cash reversal started elsewhere completes while a placement is being
+    ' entered here; the entries typed stay on the screen.
+    <Fact>
+    Public Sub CashDealEntryKeepsTheEntriesTypedWhenAReversalElsewhereCompletes()
+        SignIn()
+        Dim uc As New ObreRo.UCRCBoCashDealEntry
+        Dim remark As String = "S5A typed " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim kept As String = Nothing, completed As Boolean = False
+        Dim onCompleted As EventHandler(Of System.ComponentModel.AsyncCompletedEventArgs) = Sub(s, e) completed = True
+        OpenTab(uc, "Placement Entry", Sub()
+                                           Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").SetMyValue("FUND01")
+                                           Find(Of TextEdit)(uc, "txtAmount").Text = "250000"
+                                           Find(Of RichTextBox)(uc, "rtbRemarks").Text = remark
+                                           AddHandler FendarenServiceRef.FendarenServices.CashService.ReverseCashMultipleEventCompleted, onCompleted
+                                           Try
+                                               FendarenServiceRef.FendarenServices.CashService.ReverseCashMultipleEventAsync("S5A-ELSEWHERE", False, False)
+                                               Dim waited As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+                                               While Not completed AndAlso waited.ElapsedMilliseconds < 20000
+                                                   Application.DoEvents()
+                                                   Threading.Thread.Sleep(20)
+                                               End While
+                                           Finally
+                                               RemoveHandler FendarenServiceRef.FendarenServices.CashService.ReverseCashMultipleEventCompleted, onCompleted
+                                           End Try
+                                           kept = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbFundCode").Text & " " & Find(Of TextEdit)(uc, "txtAmount").Text & " " & Find(Of RichTextBox)(uc, "rtbRemarks").Text
+                                       End Sub)
+        Assert.True(completed)
+        Assert.Equal("FUND01 250000 " & remark, kept)
+    End Sub
 End Class
