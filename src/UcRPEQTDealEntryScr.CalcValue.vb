@@ -168,6 +168,7 @@ Partial Public Class UcRPEQTDealEntryScr
             CalcBrokerageFee.EditValue = dBrokerageFee
             CalcClearingFee.EditValue = dClearingFee
             CalcStampDuty.EditValue = dStampDuty
+            TxtOtherFee.EditValue = dOtherFee
             TxtGST.EditValue = dGST
             TxtGSTReverseCharge.EditValue = dGSTReverseCharge
             TxtVATF.EditValue = dVATF

@@ -32,9 +32,9 @@ Partial Public Class UcRPEQTDealEntryScr
                     ' count as 0.00 + 0.00 here, not 0.008 rounded to 0.01.
                     dblNet = FendarenServices.UtilityService.CurrencyRound(CDbl(CalcUnitFaceValue.EditValue) * CDbl(TxtPrice.EditValue), CStr(TxtSettCurrency.EditValue)) * intTrader
                     CalcNet.EditValue = (dblNet - FendarenServices.UtilityService.CurrencyRound(CDbl(CalcBrokerageFee.EditValue), CStr(TxtSettCurrency.EditValue)) - FendarenServices.UtilityService.CurrencyRound(CDbl(CalcClearingFee.EditValue), CStr(TxtSettCurrency.EditValue)) - FendarenServices.UtilityService.CurrencyRound(CDbl(CalcStampDuty.EditValue), CStr(TxtSettCurrency.EditValue)) - FendarenServices.UtilityService.CurrencyRound(CDbl(TxtOtherFee.Text), CStr(TxtSettCurrency.EditValue)) - FendarenServices.UtilityService.CurrencyRound(CDbl(TxtGST.Text), CStr(TxtSettCurrency.EditValue)) - FendarenServices.UtilityService.CurrencyRound(CDbl(TxtVATF.Text), CStr(TxtSettCurrency.EditValue)) - FendarenServices.UtilityService.CurrencyRound(CDbl(TxtSalesTax.Text), CStr(TxtSettCurrency.EditValue)) - FendarenServices.UtilityService.CurrencyRound(CDbl(TxtTransactionLevy.Text), CStr(TxtSettCurrency.EditValue)))
-                    ' Writing TxtGST raises TxtGST_EditValueChanged whenever the rounded value
-                    ' differs, and that handler runs the same computation again.
-                    TxtGST.EditValue = FendarenServices.UtilityService.CurrencyRound(CDbl(TxtGST.Text), CStr(TxtSettCurrency.EditValue))
+                    ' The fee shown is rounded as the net counts it. Writing it re-enters this
+                    ' handler, and the repeat stops once rounding leaves the value unchanged.
+                    TxtOtherFee.EditValue = FendarenServices.UtilityService.CurrencyRound(CDbl(TxtOtherFee.Text), CStr(TxtSettCurrency.EditValue))
                 End If
             End If
         Catch ex As Exception
