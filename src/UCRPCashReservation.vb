@@ -212,11 +212,11 @@ Public Class UCRPCashReservation
             Dim sRemarks As String = Trim(rtbRemarks.Text)
             Dim dReserveDate As Date = dtReserveStartDate.DateTime
             Dim dReserveEndDate As Date = dtReserveEndDate.DateTime
-            Dim decAmount As Double = CDec(txtAmount.Text)
             If ValidateCashEntry() = False Then
                 MessageBox.Show(strMsgDataValidationFail, strMsgHdrDataValidationFail, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
+            Dim decAmount As Double = CDec(txtAmount.Text)
 
             If sMode = "SAVE" Then
                 If FendarenServices.CashService.AddCashReservation(sFundCode, sCurrency, dReserveDate, dReserveEndDate, sRemarks, decAmount, "SAVE", "") = False Then
