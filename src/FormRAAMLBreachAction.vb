@@ -266,6 +266,7 @@ Public Class FormRAAMLBreachAction
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
+            Dim sDoneMessage As String = ""
             ' Every service update for both the resolution and its attachments runs inside this
             ' scope, and Complete is reached only after all of them succeed. An exception before
             ' that point disposes the scope incomplete, so any work enlisted in the ambient
@@ -329,7 +330,7 @@ Public Class FormRAAMLBreachAction
 
                     FendarenServices.SDFComplianceService.UpdateAMLBreachAttachments(attachment_DTNewResolution)
 
-                    MessageBox.Show("New Resolution has been created successfully.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    sDoneMessage = "New Resolution has been created successfully."
 
                     ' The attachments are reloaded from storage after the save, so the button
                     ' count shows only saved rows.
@@ -384,7 +385,7 @@ Public Class FormRAAMLBreachAction
 
                     FendarenServices.SDFComplianceService.UpdateAMLBreachAttachments(attachment_DT)
 
-                    MessageBox.Show("Resolution has been updated successfully.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    sDoneMessage = "Resolution has been updated successfully."
 
                     attachment_DT = FendarenServices.SDFComplianceService.GetAMLBreachAttachmentsByQActionId(v_qActionId)
                     btnUploadDocument.Text = "Attachments (" & attachment_DT.Rows.Count.ToString() & ")"
@@ -392,6 +393,8 @@ Public Class FormRAAMLBreachAction
 
                 ts.Complete()
             End Using
+            ' Success is told only once the scope has committed.
+            MessageBox.Show(sDoneMessage, "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             ' This runs only after the scope has closed without an exception.
             gcAMLBreachAction.DataSource = FendarenServices.SDFComplianceService.GetAMLBreachActionByBreachSerialCode(txtBreachSerialCode.EditValue.ToString)
