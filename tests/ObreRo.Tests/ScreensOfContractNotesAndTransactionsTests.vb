@@ -166,6 +166,23 @@ Public Class ScreensOfContractNotesAndTransactionsTests
     End Sub
 
     <Fact>
+    Public Sub CashReservationWithNoAmountIsRefusedAsIncomplete()
+        SignIn()
+        Dim oUC As New UCRPCashReservation
+        OpenTabCheckingLoad(oUC, "Cash Reservation", Sub()
+                                         Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+                                         Pick(oUC, "cmbFundCode", "FUND02")
+                                         Pick(oUC, "cmbSettCur", "MYR")
+                                         Find(Of DateEdit)(oUC, "dtReserveStartDate").DateTime = bizDate
+                                         Find(Of DateEdit)(oUC, "dtReserveEndDate").DateTime = bizDate.AddDays(7)
+                                         Find(Of TextEdit)(oUC, "txtAmount").Text = ""
+                                         Messages.Clear()
+                                         Press(oUC, "btnSave")
+                                         Assert.Equal({MYLanguage.Str_MsgDataValidationFail}, Messages.ToArray())
+                                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GenerateCorporateEventListsTheDaysEventsGeneratesTheOneSelectedAndDeletesAnother()
         SignIn()
         Dim oUC As New UcRPExeCorpEvt
@@ -661,6 +678,37 @@ Public Class ScreensOfContractNotesAndTransactionsTests
             stored.Rows.Remove(shortSell)
         End Try
         Assert.Equal("SY:MSTSY01", restaged)
+    End Sub
+
+    ' The other fee keyed in shows rounded to the settlement currency, as the net counts it; a new
+    ' quantity clears it, on screen as in the net.
+    <Fact>
+    Public Sub EquityDealEntryShowsTheOtherFeeAsTheNetCountsIt()
+        SignIn()
+        Dim oUC As New UcRPEQTDealEntryScr
+        OpenTabCheckingLoad(oUC, "Equity Deal Entry Screen", Sub()
+                                                 Press(oUC, "BtnEntry")
+                                                 Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Purchase"
+                                                 ListAndPick(oUC, "CmbFundCode", "FUND02")
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbFundCode"), {EventArgs.Empty})
+                                                 ListAndPick(oUC, "CmbStockCode", "5347")
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbStockCode"), {EventArgs.Empty})
+                                                 Assert.Equal("MYR", Convert.ToString(Find(Of TextEdit)(oUC, "TxtSettCurrency").EditValue))
+                                                 Dim units As CalcEdit = Find(Of CalcEdit)(oUC, "CalcUnitFaceValue")
+                                                 units.EditValue = 1000D
+                                                 Find(Of TextEdit)(oUC, "TxtPrice").EditValue = 2.5D
+                                                 Dim otherFee As TextEdit = Find(Of TextEdit)(oUC, "TxtOtherFee")
+                                                 ' The net is the gross less the fees as they are shown.
+                                                 Dim shownNet = Function(gross As Decimal) gross - {"CalcBrokerageFee", "CalcClearingFee", "CalcStampDuty", "TxtOtherFee", "TxtGST", "TxtVATF", "TxtSalesTax", "TxtTransactionLevy"}.Sum(Function(n) CDec(Find(Of TextEdit)(oUC, n).EditValue))
+                                                 otherFee.Text = "1.234"
+                                                 Assert.Equal(1.23D, CDec(otherFee.EditValue))
+                                                 Assert.Equal(shownNet(-2500D), CDec(Find(Of CalcEdit)(oUC, "CalcNet").EditValue))
+
+                                                 units.EditValue = 2000D
+                                                 GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(units, {EventArgs.Empty})
+                                                 Assert.Equal(0D, CDec(otherFee.EditValue))
+                                                 Assert.Equal(shownNet(-5000D), CDec(Find(Of CalcEdit)(oUC, "CalcNet").EditValue))
+                                             End Sub)
     End Sub
 
     <Fact>
