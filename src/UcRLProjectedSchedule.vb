@@ -146,7 +146,7 @@ Public Class UcRLProjectedSchedule
                         lblMatDateInfo.Text = .MaturityDate
                         lblBorrowerCodeInfo.Text = .qBorrowerCode
                         lblPymtFreqInfo.Text = FendarenServices.RadarLoanService.GetFreqDesc(.PymtFreq)
-                        lblIntCmpdFreqInfo.Text = FendarenServices.RadarLoanService.GetFreqDesc(.PymtFreq)
+                        lblIntCmpdFreqInfo.Text = FendarenServices.RadarLoanService.GetFreqDesc(.IntCmpdFreq)
                         lblPymtStructureInfo.Text = FendarenServices.RadarLoanService.GetPymtStructure(.PymtStructure)
                     End With
                 End If

@@ -1499,4 +1499,28 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Assert.Equal("Sukuk-linked term", onApplication)
         Assert.Equal("Sukuk-linked term", onApproval)
     End Sub
+    ' LOAN > Analysis > Projected Schedule: a loan paid yearly and compounded quarterly shows each
+    ' frequency under its own label.
+    <Fact>
+    Public Sub ProjectedScheduleShowsTheCompoundingFrequencyOfTheLoan()
+        SignIn()
+        Dim masters As DataTable = AppServer.Store.Table("BoLonApplicationMstSdf")
+        Dim master As DataRow = masters.NewRow()
+        master.ItemArray = masters.Select("qLoanAccCode = 'LOANAC01'")(0).ItemArray
+        master("qLoanAccCode") = "LQ" & DateTime.Now.ToString("HHmmssfff")
+        master("IntCmpdFreq") = "Q"
+        masters.Rows.Add(master)
+        Dim uc As New UcRLProjectedSchedule
+        Dim terms As String() = Nothing
+        Try
+            OpenTab(uc, "Projected Schedule", Sub()
+                                                  uc.cmbLoanAccCode.SetMyValue(CStr(master("qLoanAccCode")))
+                                                  uc.btnProject.PerformClick()
+                                                  terms = {uc.lblPymtFreqInfo.Text, uc.lblIntCmpdFreqInfo.Text}
+                                              End Sub)
+        Finally
+            masters.Rows.Remove(master)
+        End Try
+        Assert.Equal({"Annually", "Quarterly"}, terms)
+    End Sub
 End Class

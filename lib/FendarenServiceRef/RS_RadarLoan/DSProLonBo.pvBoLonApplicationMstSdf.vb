@@ -6,7 +6,7 @@ Namespace RS_RadarLoan
             Inherits FendarenDataTable(Of pvBoLonApplicationMstSdfRow)
 
             Public Sub New()
-                MyBase.New("pvBoLonApplicationMstSdf", "AmortPeriod", GetType(String), "AuthorizedAmt", GetType(Decimal), "IntPlus", GetType(Decimal), "IntRate", GetType(Decimal), "IntType", GetType(String), "LastPymtDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "NextPymtDate", GetType(DateTime), "PymtFreq", GetType(String), "PymtStructure", GetType(String), "qBenchmarkCode", GetType(String), "qBorrowerCode", GetType(String), "qCurrencyCode", GetType(String))
+                MyBase.New("pvBoLonApplicationMstSdf", "AmortPeriod", GetType(String), "AuthorizedAmt", GetType(Decimal), "IntCmpdFreq", GetType(String), "IntPlus", GetType(Decimal), "IntRate", GetType(Decimal), "IntType", GetType(String), "LastPymtDate", GetType(DateTime), "MaturityDate", GetType(DateTime), "NextPymtDate", GetType(DateTime), "PymtFreq", GetType(String), "PymtStructure", GetType(String), "qBenchmarkCode", GetType(String), "qBorrowerCode", GetType(String), "qCurrencyCode", GetType(String))
             End Sub
 
             Public Function NewpvBoLonApplicationMstSdfRow() As pvBoLonApplicationMstSdfRow
@@ -36,6 +36,15 @@ Namespace RS_RadarLoan
                 End Get
                 Set(ByVal value As Decimal)
                     Me("AuthorizedAmt") = value
+                End Set
+            End Property
+
+            Public Property IntCmpdFreq As String
+                Get
+                    Return GetValue(Of String)("IntCmpdFreq")
+                End Get
+                Set(ByVal value As String)
+                    Me("IntCmpdFreq") = value
                 End Set
             End Property
 
