@@ -475,6 +475,8 @@ Public Class UcRProBuySell
                         ' A purchase's property code is the new one typed in TxtStockCode, a sale's the holding picked.
                         If Not FendarenServices.TransactionService.PropDeal(Me.CmbFundCode.Text, If(sTranType = "PB", Me.TxtStockCode.Text, Me.CmbStockCode.Text), "", sTranType, Me.dtTradeDate.DateTime, False, 0, 0, CDate("01-01-3000"), 0, 0, 0, "CSH", 0, "N/A", sErrMsg, Me.dtTradeDate.DateTime, Me.CmbCP.Text, Me.TxtExchangeRate.Text, Me.TxtCommission.Text, Me.TxtOtherExpenses.Text, Me.TxtStampDuty.Text, Me.dtSettleDate.DateTime, Me.TxtCostSC.text, Me.TxtRemark.Text, Me.TxtTaxes.Text) Then
                             MessageBox.Show(sErrMsg)
+                            ' A refused deal writes nothing more and keeps the entry on the panel.
+                            Exit Sub
                         End If
                         FendarenServices.RadarPropertyService.Update_aaProSecurityPdf(dtProSecurityPdf)
                         FendarenServices.SDFTranService.AddGeneralSecurity(dtSecuritySdf)
@@ -482,6 +484,8 @@ Public Class UcRProBuySell
                         ts.Complete()
                     Catch ex As Exception
                         ts.Dispose()
+                        ' The failure goes on to the outer handler, so no success is shown and the panel keeps its entry.
+                        Throw
                     End Try
                 End Using
                 MessageBox.Show(MYLanguage.Str_SuccessfullySaved, MYLanguage.Str_Save, MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -677,6 +677,63 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Assert.Equal("PRO", CStr(security("qProductType")))
         Assert.Equal({MainMdl.MYLanguage.Str_SuccessfullySaved, MainMdl.MYLanguage.Str_SuccessfullySaved}, Messages.ToArray())
     End Sub
+    ' Property > Buy | Sell: a purchase whose security row the server refuses shows the error, no
+    ' success, and keeps its entry; a sale the server refuses (the fund holds no such property)
+    ' writes no property or security row and keeps the entry too.
+    <Fact>
+    Public Sub PropertySaveTheServerRefusesKeepsTheEntry()
+        SignIn()
+        Dim code As String = "PF" & DateTime.Now.ToString("HHmmssfff")
+        Dim securities As DataTable = AppServer.Store.Table("aaAAASecuritySdf")
+        Dim refuse As DataRowChangeEventHandler = Sub(s, e)
+                                                      If e.Action = DataRowAction.Add AndAlso Convert.ToString(e.Row("qStockCode")) = code Then Throw New InvalidOperationException("Security code refused")
+                                                  End Sub
+        Dim uc As New UcRProBuySell
+        Dim kept As String() = Nothing
+        AddHandler securities.RowChanging, refuse
+        Try
+            OpenTab(uc, "BUY | SELL", Sub()
+                                          uc.CmbFundCode.SetMyValue("FUND01")
+                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                          uc.CmbTranMode.SelectedIndex = 0
+                                          uc.TxtStockCode.Text = code
+                                          uc.TxtPropertyName.Text = "Menara Refused"
+                                          uc.TxtDesc.Text = "Office tower"
+                                          uc.CmbCountry.SetMyValue("MY")
+                                          uc.CmbFunCurrency.SetMyValue("MYR")
+                                          uc.CmbPropertyType.SetMyValue("COMM")
+                                          uc.TxtAddress.Text = "2 Jalan Test, Kuala Lumpur"
+                                          uc.TxtLocationCode.Text = "KL01"
+                                          uc.TxtLocationRating.Text = "A"
+                                          uc.TxtCostSC.Text = "1250000"
+                                          uc.TxtExchangeRate.Text = "1"
+                                          uc.TxtStampDuty.Text = "25000"
+                                          uc.TxtOtherExpenses.Text = "1500"
+                                          uc.TxtRemark.Text = "Bought"
+                                          uc.CmbCP.SetMyValue("BRK01")
+                                          uc.BtnSave.PerformClick()
+                                          RemoveHandler securities.RowChanging, refuse
+                                          Dim afterPurchase As String = uc.TxtStockCode.Text
+                                          uc.CmbTranMode.SelectedIndex = 1
+                                          uc.CmbStockCode.SetMyValue(code & "S")
+                                          uc.TxtCommission.Text = "0"
+                                          uc.TxtTaxes.Text = "0"
+                                          uc.TxtRealisedGain.Text = "0"
+                                          uc.TxtFXGain.Text = "0"
+                                          uc.BtnSave.PerformClick()
+                                          kept = {afterPurchase, uc.TxtStockCode.Text}
+                                      End Sub)
+        Finally
+            RemoveHandler securities.RowChanging, refuse
+            For Each table As String In {"aaProSecurityPdf", "BoAAAPositionMstHst", "BoAAAPositionTrn"}
+                AppServer.Store.Delete(table, "qStockCode", code)
+            Next
+        End Try
+        Assert.Equal({code, code}, kept)
+        Assert.Empty(securities.Select("qStockCode = '" & code & "'"))
+        Assert.DoesNotContain(MainMdl.MYLanguage.Str_SuccessfullySaved, Messages)
+        Assert.Contains("Fund FUND01 holds no property " & code & "S.", Messages)
+    End Sub
     ' Property > Rent: a rent with nothing keyed is not saved; the parcel picked brings its lettable
     ' area, the rent per square foot typed gives the gross rent, and the rent is saved on the parcel,
     ' now let to the tenant, and the screen is cleared.
