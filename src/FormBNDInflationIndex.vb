@@ -348,8 +348,9 @@ Public Class FormBNDInflationIndex
             End If
         Next
         If ExitFlag = False Then
-            ' On Yes the stored rows are deleted here, straight away and before the caller saves
-            ' the table. The saved rows then take their place.
+            ' On Yes a new row for a stored day takes the stored row as its original, so the
+            ' caller's one save replaces that row and a failed save leaves it stored. A loaded row
+            ' moved onto a stored day has the stored row deleted here, before the caller saves.
             If MessageBox.Show(MYLanguage.Str_ExistingDataDetected & vbCr & vbCr & DTHistoryDateStr & vbCr & MYLanguage.Str_SureUploadBNDInflationIndex, MYLanguage.Str_DuplicateDetected, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
 
@@ -358,8 +359,13 @@ Public Class FormBNDInflationIndex
                 For count As Integer = 0 To DTInflationIndex.Rows.Count - 1
                     If DTInflationIndex(count).RowState <> DataRowState.Deleted Then
                         If (DTInflationIndex(count).HistoryDate < (dtpStartDate.DateTime)) Or (DTInflationIndex(count).HistoryDate > dtpEndDate.DateTime) Then
-                            If FendarenServices.SDFBondService.GetSelectedIndexValue(DTInflationIndex(count).qIndexCode, DTInflationIndex(count).HistoryDate, DTInflationIndex(count).HistoryDate).Rows.Count > 0 Then
-                                FendarenServices.SDFBondService.DeleteInflationIndex(DTInflationIndex(count).qIndexCode, DTInflationIndex(count).HistoryDate)
+                            DTduplicate = FendarenServices.SDFBondService.GetSelectedIndexValue(DTInflationIndex(count).qIndexCode, DTInflationIndex(count).HistoryDate, DTInflationIndex(count).HistoryDate)
+                            If DTduplicate.Rows.Count > 0 Then
+                                If DTInflationIndex(count).RowState = DataRowState.Added Then
+                                    DTInflationIndex.Merge(DTduplicate, True)
+                                Else
+                                    FendarenServices.SDFBondService.DeleteInflationIndex(DTInflationIndex(count).qIndexCode, DTInflationIndex(count).HistoryDate)
+                                End If
                             End If
                         End If
                     End If

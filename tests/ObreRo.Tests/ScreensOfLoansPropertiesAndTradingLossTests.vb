@@ -518,6 +518,40 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Assert.Equal(1.375D, CDec(stored("IndexValue")))
     End Sub
 
+    ' Portfolio > Bond Inflation Index: a new day moved onto a day stored outside the range and confirmed,
+    ' whose save the server then refuses, leaves the stored day and its value.
+    <Fact>
+    Public Sub InflationIndexReplacementTheServerRefusesKeepsTheStoredDay()
+        SignIn()
+        Dim indexes As DataTable = AppServer.Store.Table("aaBNDInflationIndex")
+        Dim refuse As DataRowChangeEventHandler = Sub(s, e)
+                                                      If Convert.ToString(e.Row("qIndexCode")) = "CPISG" AndAlso CDate(e.Row("HistoryDate")).Date = New Date(2026, 1, 3) Then Throw New InvalidOperationException("Index value refused")
+                                                  End Sub
+        Dim frm As New FormBNDInflationIndex
+        AddHandler indexes.RowChanging, refuse
+        Try
+            OpenDialog(frm, Sub()
+                                frm.CmbIndexType.EditValue = "CPISG"
+                                frm.dtpStartDate.DateTime = New Date(2026, 2, 10)
+                                frm.dtpEndDate.DateTime = New Date(2026, 2, 12)
+                                frm.BtnSearch.PerformClick()
+                                frm.gcIndexView.SetRowCellValue(0, "HistoryDate", New Date(2026, 1, 3))
+                                frm.gcIndexView.SetRowCellValue(0, "IndexValue", 3.75D)
+                                Answers.Enqueue(DialogResult.Yes)
+                                Answers.Enqueue(DialogResult.Yes)
+                                frm.BtnSave.PerformClick()
+                            End Sub)
+        Finally
+            RemoveHandler indexes.RowChanging, refuse
+            ' a stored row whose change was refused is left as it was
+            For Each row As DataRow In indexes.Rows
+                If row.HasVersion(DataRowVersion.Proposed) Then row.CancelEdit()
+            Next
+        End Try
+        Dim stored As DataRow = Assert.Single(indexes.Select("qIndexCode = 'CPISG'").Where(Function(r) CDate(r("HistoryDate")).Date = New Date(2026, 1, 3)))
+        Assert.Equal(2.5D, CDec(stored("IndexValue")))
+    End Sub
+
     ' Portfolio > Issue Size: a stock's issue sizes in the range are listed; an edited size survives a
     ' new search answered No, and Save stores the edit.
     <Fact>
