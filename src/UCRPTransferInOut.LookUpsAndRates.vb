@@ -183,15 +183,13 @@ Partial Public Class UcRPTransferInOut
         If transferType = "SK" Then
             For i As Integer = 0 To (dtTransferData.Rows.Count - 1)
                 ' Only rows dated before today's business date are looked up in history. Rows on
-                ' or after that date pass without a check, and the loop returns on the first row
-                ' it checks.
+                ' or after that date pass without a check, and the first row checked with no
+                ' holding stops the save.
                 If dtTransferData(i).Item("AccDate") < dtTodayBizDate Then
                     ' The holding is looked up by a master ID built as fund code, "*", stock code,
                     ' taken as of the row's own AccDate.
                     Dim objDataTable As DataTable = FendarenServices.RadarPortFolioService.GetDataByHistoryDateNMasterID(dtTransferData(i).Item("AccDate"), dtTransferData(i).Item("qFundCode") & "*" & dtTransferData(i).Item("qStockCode"), 0)
-                    If objDataTable.Rows.Count > 0 Then
-                        Return True
-                    Else
+                    If objDataTable.Rows.Count = 0 Then
                         MessageBox.Show(MYLanguage.Str_NoHolding & dtTransferData(i).Item("qFundCode") & "*" & dtTransferData(i).Item("qStockCode") & " (" & dtTransferData(i).Item("AccDate") & ")", MYLanguage.Str_Warning, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Return False
                     End If

@@ -1614,4 +1614,43 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         End Try
         Assert.Equal({"Annually", "Quarterly"}, terms)
     End Sub
+
+    ' Portfolio > Equity Transfer In and Out: a transfer out of two back-dated rows, the first from a
+    ' fund holding the stock and the second from one holding none, is refused naming the second row,
+    ' and both rows stay listed.
+    <Fact>
+    Public Sub EquityTransferOutWithALaterRowHoldingNothingIsRefused()
+        SignIn()
+        Dim positions As DataTable = AppServer.Store.Table("BoAAAPositionMstHst")
+        Dim holding As DataRow = positions.NewRow()
+        holding("qStockCode") = "FUND01*5347"
+        holding("qFundCode") = "FUND01"
+        positions.Rows.Add(holding)
+        Dim main = MainWindowTests.StartMainWindow()
+        Dim listed As Integer = -1
+        Try
+            MainWindowTests.RunMainWindow(main, Sub()
+                                                    main.RibbonControl.Items.Cast(Of DevExpress.XtraBars.BarItem)().Single(Function(i) i.Name = "BtnRPEqtTransferInOut").PerformClick()
+                                                    Dim uc As UcRPTransferInOut = Find(Of DevExpress.XtraTab.XtraTabControl)(main.MdiChildren.Single(Function(f) f.Name = "FormRadarPortFolioMain"), "XtcPortFolio").SelectedTabPage.Controls.OfType(Of UcRPTransferInOut)().Single()
+                                                    uc.rgTransferType.SelectedIndex = 1
+                                                    For Each fund As String In {"FUND01", "FUND02"}
+                                                        uc.cmbFundCode.SetMyValue(fund)
+                                                        uc.cmbStockCode.SetMyValue("5347")
+                                                        uc.dtpAccDate.DateTime = New Date(2026, 3, 2)
+                                                        uc.cmbMasterID.SetMyValue("M" & fund)
+                                                        uc.CalcPurchasePrice.Value = 2.5D
+                                                        uc.CalcUFV.Value = 1000D
+                                                        uc.CalcExchangeRate.Value = 1D
+                                                        uc.BtnAdd.PerformClick()
+                                                    Next
+                                                    uc.BtnSave.PerformClick()
+                                                    listed = ListedIn(uc.GridControl1, "qFundCode").Count
+                                                End Sub)
+        Finally
+            positions.Rows.Remove(holding)
+        End Try
+        Assert.Equal(2, listed)
+        Assert.DoesNotContain(MainMdl.MYLanguage.Str_RecordSaved, Messages)
+        Assert.Contains(Messages, Function(m) m.StartsWith(MainMdl.MYLanguage.Str_NoHolding & "FUND02*5347"))
+    End Sub
 End Class
