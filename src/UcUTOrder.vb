@@ -160,6 +160,7 @@ Public Class UcUTOrder
         Dim FoTrnList As New FormUTFFoTrnListing("O", "%%", "%%", "%%")
         Dim sOrderID As String = Nothing
         FoTrnList.ShowDialog()
+        FoTrnList.GetUTFFoOrderID(sOrderID, "", "", "", Nothing, "")
 
         DTUTFOrder = New DataTable
 

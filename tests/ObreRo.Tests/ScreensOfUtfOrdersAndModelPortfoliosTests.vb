@@ -889,6 +889,47 @@ Public Class ScreensOfUtfOrdersAndModelPortfoliosTests
         End Try
     End Sub
 
+    ' UTF Order, Order List: the order picked in the listing opens in the screen, with its order ID,
+    ' stock, counterparty, dates, price and its fund's units.
+    <Fact>
+    Public Sub UtfOrderListOpensTheOrderPickedInTheListing()
+        SignIn()
+        Dim orderID As String = "UTO" & DateTime.Now.Ticks.ToString().Substring(10)
+        AppServer.Store.Insert("FoUTFPositionTrn", "qUTFTrnID", orderID & "T1", "qUTFOrderID", orderID, "qCPCode", "FHL01", "qStockCode", "UTF001", "qFundCode", "FUND01", "qTrnCode", "UP",
+                               "TradeDate", #6/12/2031#, "ValueDate", #6/13/2031#, "OrderUnit", 1000D, "OrderProceed", 0D, "TranPrice", 1.5, "Remarks", "Month end top up", "Uploaded", "N")
+        Dim uc As New ObreRo.UcUTOrder
+        Dim shownID As String = Nothing, stock As Object = Nothing, counterParty As Object = Nothing, valueDate As Object = Nothing, remarks As String = Nothing
+        Dim loaded As DataTable = Nothing
+        Try
+            OpenTab(uc, "UTF Order",
+                    Sub()
+                        WhenShown(Of ObreRo.FormUTFFoTrnListing)(
+                            Sub(f)
+                                Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
+                                CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf(orderID)
+                                ' The listing offers the pending orders (N); the screen opens an order held as open (O).
+                                AppServer.Store.Table("FoUTFPositionTrn").Select("qUTFOrderID = '" & orderID & "'")(0)("Uploaded") = "O"
+                                Press(f, "btnEdit")
+                            End Sub)
+                        Press(uc, "btnList")
+                        shownID = Find(Of LabelControl)(uc, "lblOrderIDText").Text
+                        stock = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").EditValue
+                        counterParty = Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCPCode").EditValue
+                        valueDate = Find(Of DateEdit)(uc, "dtpValDate").EditValue
+                        remarks = Find(Of MemoEdit)(uc, "mmRemarks").Text
+                        loaded = CType(Find(Of DevExpress.XtraGrid.GridControl)(uc, "gcUTFOrder").DataSource, DataTable)
+                    End Sub)
+        Finally
+            AppServer.Store.Delete("FoUTFPositionTrn", "qUTFOrderID", orderID)
+        End Try
+        Assert.Equal(orderID, shownID)
+        Assert.Equal("UTF001", Convert.ToString(stock))
+        Assert.Equal("FHL01", Convert.ToString(counterParty))
+        Assert.Equal(#6/13/2031#, CDate(valueDate))
+        Assert.Equal("Month end top up", remarks)
+        Assert.Equal({"FUND01 1000"}, loaded.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode")) & " " & CDec(r("OrderUnit")).ToString("0")).ToArray())
+    End Sub
+
     ''' <summary>Runs the step with the end of day integration marked completed (the company setting the
     ''' UTF order screens check), then marks it as before.</summary>
     Private Shared Sub WithEndOfDayCompleted(ByVal stepToRun As Action)
