@@ -61,8 +61,7 @@ Partial Public Class UCRAAgentPaymentFile
                         Dim ClientRefNo As String = dtPrint(i)("ReferenceNo").ToString.Replace("*", "_")
                         Dim policyRefNo As String = dtPrint(i)("qFundCode")
                         Dim remark As String = ""
-                        ' ReferenceNo must have at least three characters, or Substring throws.
-                        If dtPrint(i)("ReferenceNo").ToString.Substring(0, 3) = "INV" Then
+                        If dtPrint(i)("ReferenceNo").ToString.StartsWith("INV") Then
                             remark = "IXTAZO Commission"
                         Else
                             remark = dtPrint(i)("qTranID").ToString.Replace("*", "_")

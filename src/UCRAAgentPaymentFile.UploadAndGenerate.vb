@@ -192,11 +192,11 @@ Partial Public Class UCRAAgentPaymentFile
                     ' The first row's ReferenceNo prefix picks the file name for the whole batch.
                     ' The yyyyMMdd date is then appended, giving, say, AGENTPAYMENT followed by
                     ' the date.
-                    If dtFile(0)("ReferenceNo").ToString().Substring(0, 3) = "INV" Then
+                    If dtFile(0)("ReferenceNo").ToString().StartsWith("INV") Then
                         fileName = "AGENTPAYMENT"
-                    ElseIf dtFile(0)("ReferenceNo").ToString().Substring(0, 3) = "SEC" Then
+                    ElseIf dtFile(0)("ReferenceNo").ToString().StartsWith("SEC") Then
                         fileName = "WITHDRAWALPAYMENT"
-                    ElseIf dtFile(0)("ReferenceNo").ToString().Substring(0, 2) = "OD" Then
+                    ElseIf dtFile(0)("ReferenceNo").ToString().StartsWith("OD") Then
                         fileName = "FUNDHOUSEPAYMENT"
                     Else
                         fileName = "PAYMENT"

@@ -21,6 +21,7 @@ Partial Public Class UCRAAgentPaymentFile
          MessageBox.Show("Does not have write access to current path.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
          Return False
       End Try
+      Try
       Dim TotalAmount As Double = 0
       Dim RowCount As Integer = 0
       Dim textRead As String = ""
@@ -50,8 +51,7 @@ Partial Public Class UCRAAgentPaymentFile
             Dim FundCode As String = dtPrint(DTCount)("qFundCode")
             Dim TranID As String = ""
 
-            ' ReferenceNo must have at least three characters, or Substring throws.
-            If (dtPrint(DTCount)("ReferenceNo").ToString.Substring(0, 3) = "INV") Then
+            If (dtPrint(DTCount)("ReferenceNo").ToString.StartsWith("INV")) Then
                TranID = "IXTAZO Commission"
             Else
                TranID = dtPrint(DTCount)("qTranID").ToString.Replace("*", "_")
@@ -149,7 +149,10 @@ Partial Public Class UCRAAgentPaymentFile
       tw.Write("99" & "|" & RowCount.ToString & "|" & TotalAmountFormatted & "|" & BatchHash & "|||||||||||||||||||||||||")
 
       tw.Write(tw.NewLine)
-      tw.Close()
+      Finally
+         ' Closed even when a row throws, so the file is not left open and locked.
+         tw.Close()
+      End Try
 
       Return True
 

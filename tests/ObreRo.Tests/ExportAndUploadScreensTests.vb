@@ -299,7 +299,73 @@ Public Class ExportAndUploadScreensTests
         Assert.Equal({"-100", "-40"}, daily)
     End Sub
 
+    ' AGENCY > Payment File, Generate with the IT/IG method: the batch loaded is written to the folder the
+    ' user picks, a header, a line a payment and a trailer, also for a reference number of two characters;
+    ' a payment that cannot be written ends the file in an error, and the file is closed, holding what
+    ' was written before it.
+    <Fact>
+    Public Sub PaymentFileGenerateWritesTheBatchAndClosesTheFileWhenAPaymentFails()
+        SignIn()
+        Dim batch As String = "PF" & DateTime.Now.Ticks.ToString().Substring(10)
+        AppServer.Store.Insert("sp_GetPaymentFileView", "BatchID", batch, "qTranID", batch & "T1", "qPaymentID", batch & "P1", "ReferenceNo", "R7", "qTrnCode", "CP", "qFundCode", "FUND01",
+                               "qCPCode", "BRK01", "qCurrencyCode", "MYR", "Amount", 250.5D, "PaymentMode", "IT", "PaymentType", "IT", "PaymentNo", "", "PaymentGroupName", "AGENT",
+                               "PaymentDate", #3/20/2031#, "UploadDate", #3/20/2031#, "BeneficiaryName", "Tan Ah Kow", "BeneficiaryID", "880101145678", "IDType", "NRIC",
+                               "BeneficiaryBankAcc", "514012345678", "BankAccName", "Tan Ah Kow", "BICCode", "MBBEMYKL", "DebittingBankAcc", "514000001", "Status", "F", "StockName", "", "TrnDesc", "")
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "pf-" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        IO.Directory.CreateDirectory(folder)
+        Dim path As String = IO.Path.Combine(folder, "PAYMENT" & Now.ToString("yyyyMMdd") & ".txt")
+        Dim written As String() = Nothing, afterFailure As String() = Nothing
+        Try
+            Dim ucTemp As New ObreRo.UCRAAgentPaymentFile
+            Tab(ucTemp, "Generate Payment File",
+                Sub()
+                    ucTemp.XtraTabControl1.SelectedTabPage = ucTemp.XtraTabPage2
+                    Find(Of FendarenControls.FendarenLookUpEdit)(ucTemp, "cmbBatchID").SetMyValue(batch)
+                    Press(ucTemp, "btnLoad")
+                    Find(Of DevExpress.XtraEditors.CheckEdit)(ucTemp, "ceChangePayMethod").Checked = True
+                    ChooseFolder(folder)
+                    Press(ucTemp, "btnGenerate")
+                    written = IO.File.ReadAllLines(path)
+                    ' The beneficiary's account cleared in the grid (Ctrl+Del leaves it empty): the payment cannot be written.
+                    Press(ucTemp, "btnLoad")
+                    CType(Find(Of GridControl)(ucTemp, "gcAgentPaymentFile").MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "BeneficiaryBankAcc", DBNull.Value)
+                    ChooseFolder(folder)
+                    Press(ucTemp, "btnGenerate")
+                    afterFailure = IO.File.ReadAllLines(path)
+                End Sub)
+        Finally
+            AppServer.Store.Delete("sp_GetPaymentFileView", "BatchID", batch)
+            AppServer.Store.Delete("dtPaymentFile", "qTranID", batch & "T1")
+        End Try
+        Assert.Single(Messages, Function(m) m.StartsWith("Your File is successfully saved"))
+        Assert.Equal(3, written.Length)
+        Assert.StartsWith("00|CORPID01|" & batch & "|", written(0))
+        Assert.StartsWith("01|IT|AGENT||20032031|||R7||" & batch & "T1|MYR|250.50|Y|MYR|514000001|514012345678|", written(1))
+        Assert.StartsWith("99|1|250.50|", written(2))
+        Assert.StartsWith("00|CORPID01|" & batch & "|", afterFailure.Single())
+        IO.Directory.Delete(folder, True)
+    End Sub
+
     ' ---- helpers ----
+
+    ' Answers the next folder dialog (Mono's folder browser, a window of Windows Forms itself) with that folder.
+    Private Shared Sub ChooseFolder(ByVal folder As String)
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                      If Not open.Visible OrElse open.GetType().Assembly IsNot GetType(Form).Assembly Then Continue For
+                                      Dim tree As TreeView = AllControls(open).OfType(Of TreeView)().FirstOrDefault()
+                                      Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "OK")
+                                      If tree Is Nothing OrElse okButton Is Nothing Then Continue For
+                                      poll.Stop()
+                                      Dim dialog = CType(tree.GetType().GetField("parentDialog", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(tree), FolderBrowserDialog)
+                                      dialog.SelectedPath = folder
+                                      okButton.PerformClick()
+                                      Return
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
 
     ''' <summary>The cells of the pivot's row of that fund and category under the settlement dates given, as the screen shows them.</summary>
     Private Shared Function PivotCells(ByVal root As Control, ByVal fundCode As String, ByVal category As String, ByVal ParamArray dates() As String) As String()
