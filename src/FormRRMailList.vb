@@ -87,9 +87,11 @@ Public Class FormRRMailList
         End Try
     End Sub
     ''' <summary>
-    ''' Clears only the name, the description and the grid. The type and the edit state are kept.
+    ''' Clears the name, the description and the grid, and ends the edit state, so the next save
+    ''' inserts a new group. The type is kept.
     ''' </summary>
     Private Sub init()
+        sFunction = Nothing
         txtDescription.Text = ""
         txtMailGroup.Text = ""
         DT_Email.Clear()
@@ -130,8 +132,7 @@ Public Class FormRRMailList
                 If sFunction = "Edit" Then
                     RadarReportService.UpdateCollateEmail(txtMailGroup.Text, txtDescription.Text, sEmail, sMail, CmbType.Text)
                     MsgBox(MYLanguage.Str_SuccessEditMailGroup, MsgBoxStyle.Information, MYLanguage.Str_Edit)
-                    ' init() leaves sFunction and sMail unchanged, so a later save from this
-                    ' dialog still takes the update path.
+                    ' init() clears sFunction, so a later save from this dialog inserts a new group.
                     init()
                 Else
                     RadarReportService.InsertCollateEmail(txtMailGroup.Text, txtDescription.Text, sEmail, CmbType.Text)

@@ -235,7 +235,8 @@ Public Class PlatformServiceScreensTests
 
     ' The collate screen's mail group (FormCollateParam.ComboAdd opens FormRRMailList): a group needs its
     ' name and description; the group saved with its addresses (RadarReportService) opens again for
-    ' editing with them, and saved under a new name it replaces the old one.
+    ' editing with them, and saved under a new name it replaces the old one; a group entered next in the
+    ' same dialog is saved as a new group, the edited one kept.
     <Fact>
     Public Sub MailGroupIsSavedThenOpenedForEditingAndRenamed()
         SignIn()
@@ -265,11 +266,16 @@ Public Class PlatformServiceScreensTests
                                 shown = CType(Find(Of GridControl)(frmEdit, "grd").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Email"))).ToArray()
                                 Find(Of TextBox)(frmEdit, "txtMailGroup").Text = group & "R"
                                 Press(frmEdit, "btnSave")
+                                Find(Of TextBox)(frmEdit, "txtMailGroup").Text = group & "N"
+                                Find(Of TextBox)(frmEdit, "txtDescription").Text = "Quarter end pack"
+                                CType(Find(Of GridControl)(frmEdit, "grd").DataSource, DataTable).Rows.Add("audit@localhost")
+                                Press(frmEdit, "btnSave")
                             End Sub)
         Assert.Equal({"fa@localhost", "trustee@localhost"}, shown)
-        Assert.Equal({MYLanguage.Str_SuccessEditMailGroup}, Messages.ToArray())
+        Assert.Equal({MYLanguage.Str_SuccessEditMailGroup, MYLanguage.Str_MailGroupSaved}, Messages.ToArray())
         Assert.Empty(StoreRows("_RptMailList", "MailGroup", group))
         Assert.Equal("fa@localhost;trustee@localhost", CStr(StoreRows("_RptMailList", "MailGroup", group & "R").Single()("Email")))
+        Assert.Equal("audit@localhost", CStr(StoreRows("_RptMailList", "MailGroup", group & "N").Single()("Email")))
     End Sub
 
     ' PORTFOLIO > Setting > Security Policy Settings: the security settings are listed as editors; a
