@@ -174,13 +174,19 @@ Partial Public Class UcRPFXOrder
             If DtOrder.Rows.Count > 0 Then
 
                 dtpTradeDate.EditValue = DtOrder(0).TradeDate
-                ' This must come after the trade date. Setting dtpTradeDate runs
-                ' cmbSettleTypeNDate_EditValueChanged, and without this line the spot date would
-                ' be the one derived from the current settle type, not the stored one.
-                dtpSpotDate.EditValue = DtOrder(0).SettleDate
-
+                ' The settle type is worked out from the trade and settle dates, as for
+                ' instructions, and the combo is locked.
+                If getWorkDayDiff(DtOrder(0).TradeDate, DtOrder(0).SettleDate) >= 2 Then
+                    sSettleType = StrCmdSPOT
+                Else
+                    sSettleType = StrCmdTOM
+                End If
                 cmbSettleType.EditValue = sSettleType
                 cmbSettleType.Properties.ReadOnly = True
+                ' This must come after the trade date and the settle type. Setting either runs
+                ' cmbSettleTypeNDate_EditValueChanged, and without this line the spot date would
+                ' be the one derived from the settle type, not the stored one.
+                dtpSpotDate.EditValue = DtOrder(0).SettleDate
 
                 cmbCurrPair.SetMyValue(DtOrder(0).CurrencyPair)
                 Me.txtGroupID.Text = DtOrder(0).qGroupID

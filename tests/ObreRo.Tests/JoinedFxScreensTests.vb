@@ -27,6 +27,10 @@ Public Class JoinedFxScreensTests
                                                    Press(myUc, "btnList")
                                                    Assert.Equal("FXJGRP02", Find(Of TextEdit)(myUc, "txtGroupID").Text)
                                                    Assert.Equal("Farid Ismail", Find(Of TextEdit)(myUc, "txtTreasuryDealer").Text)
+                                                   ' Traded Monday 2 March, settled Wednesday 4 March: two working days, so SPOT, locked, with the stored settle date.
+                                                   Assert.Equal(MainMdl.MYLanguage.Str_SPOT, Find(Of ComboBoxEdit)(myUc, "cmbSettleType").Text)
+                                                   Assert.True(Find(Of ComboBoxEdit)(myUc, "cmbSettleType").Properties.ReadOnly)
+                                                   Assert.Equal(New Date(2026, 3, 4), Find(Of DateEdit)(myUc, "dtpSpotDate").DateTime.Date)
                                                    Dim orders As GridControl = Find(Of GridControl)(myUc, "GridControl1")
                                                    Assert.Equal({"FXJCUR03"}, ListedIn(orders, "qCurTrnID").ToArray())
                                                    Assert.Equal({5000D}, ListedIn(orders, "BuyAmt").Select(Function(a) CDec(a)).ToArray())
