@@ -150,9 +150,9 @@ Partial Public Class UcRPFXSwap
     End Sub
 
     ''' <summary>
-    ''' This handles both KeyDown and KeyUp, so each key press passes through twice.
+    ''' This handles KeyDown only, so each key press passes through once.
     ''' </summary>
-    Private Sub gv_Key(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles gvFXSwap.KeyDown, gvFXSwap.KeyUp
+    Private Sub gv_Key(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles gvFXSwap.KeyDown
         Try
             Dim rowno As Integer = gvFXSwap.RowCount - 1
             If e.KeyCode = Keys.Insert And bNew Then

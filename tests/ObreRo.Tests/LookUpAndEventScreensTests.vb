@@ -48,6 +48,31 @@ Public Class LookUpAndEventScreensTests
         Assert.Empty(Messages)
     End Sub
 
+    ' PORTFOLIO > FX Swap, new entry: one press of Delete (key down, then key up) in the allocation
+    ' grid removes the focused fund's row only.
+    <Fact>
+    Public Sub FxSwapDeleteKeyRemovesOnlyTheFocusedRow()
+        SignIn()
+        Dim uc As New UcRPFXSwap
+        Dim left As String() = Nothing
+        OpenTab(uc, "FX Swap", Sub()
+                                   Dim dt As DataTable = CType(uc.gcFXSwap.DataSource, DataTable)
+                                   dt.Rows(0)("qFundCode") = "FUND01"
+                                   For Each fund As String In {"FUND02", "FUND03"}
+                                       Dim row As DataRow = dt.NewRow()
+                                       row("qFundCode") = fund
+                                       dt.Rows.Add(row)
+                                   Next
+                                   uc.gvFXSwap.FocusedRowHandle = 0
+                                   Dim table As DataGridView = uc.gcFXSwap.Controls.OfType(Of DataGridView)().First()
+                                   For Each keyEvent As String In {"OnKeyDown", "OnKeyUp"}
+                                       GetType(Control).GetMethod(keyEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {New KeyEventArgs(Keys.Delete)})
+                                   Next
+                                   left = dt.Select().Select(Function(r) CStr(r("qFundCode"))).ToArray()
+                               End Sub)
+        Assert.Equal({"FUND02", "FUND03"}, left)
+    End Sub
+
     ' PORTFOLIO > Fund Expenses Payment: the fund look-up fills from the fund table, and the
     ' expense type look-up from the expense payment types (EXPENSESTYPE); Search lists the fund's
     ' payments of the dates.
