@@ -58,8 +58,9 @@ Partial Public Class UcRPFXDealEntry
             Dim handle As New IntPtr()
 
             ' Quit alone may leave the Excel process running while COM references remain, so the
-            ' process id is taken from the application window handle and the process is killed.
-            handle = New IntPtr(xlApp.Parent.Hwnd)
+            ' process id is taken from the application window handle, read in RunProcess before
+            ' Excel was quit, and the process is killed.
+            handle = ipExcelHwnd
             ' Collecting and running finalizers releases the interop wrappers before the process
             ' is ended.
             GC.Collect()
@@ -75,9 +76,9 @@ Partial Public Class UcRPFXDealEntry
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Dim iExcelProcessID As Integer
                 Dim ipExcelProcessID As IntPtr = IntPtr.Zero
-                ' The handle is read before Quit so the Excel process can still be found after
-                ' shutdown.
-                ipExcelProcessID = New IntPtr(xlApp.Parent.Hwnd)
+                ' The handle was read in RunProcess before Excel was quit, so the Excel process can
+                ' still be found after shutdown.
+                ipExcelProcessID = ipExcelHwnd
                 xlApp.DisplayAlerts = False
                 xlApp.Workbooks.Close()
                 xlApp.Quit()
@@ -101,8 +102,7 @@ Partial Public Class UcRPFXDealEntry
         Dim iprogress As Integer
         Try
             xlApp = New Excel.Application
-            Dim handle As New IntPtr()
-            handle = New IntPtr(xlApp.Parent.Hwnd)
+            ipExcelHwnd = New IntPtr(xlApp.Parent.Hwnd)
             xlWorkBook = xlApp.Workbooks.Open(v_ExcelFilePath)
             bSheetNameExist = False
 

@@ -105,6 +105,11 @@ Partial Public Class UcRPFXDealEntry
     ''' released.
     ''' </summary>
     Private xlApp As Excel.Application
+    ''' <summary>
+    ''' Excel's window handle, read by RunProcess while Excel still runs, so the process can be
+    ''' found and ended after Quit.
+    ''' </summary>
+    Private ipExcelHwnd As IntPtr
     Private bImport As Boolean
 
     ''' <summary>
