@@ -906,7 +906,8 @@ Public Class ScreensOfUtfOrdersAndModelPortfoliosTests
                         WhenShown(Of ObreRo.FormUTFFoTrnListing)(
                             Sub(f)
                                 Dim rows = Find(Of DevExpress.XtraGrid.GridControl)(f, "gcUTFFO")
-                                CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = ListedIn(rows, "qUTFOrderID").IndexOf(orderID)
+                                Dim view = CType(rows.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                view.FocusedRowHandle = view.GetRowHandle(ListedIn(rows, "qUTFOrderID").IndexOf(orderID))
                                 ' The listing offers the pending orders (N); the screen opens an order held as open (O).
                                 AppServer.Store.Table("FoUTFPositionTrn").Select("qUTFOrderID = '" & orderID & "'")(0)("Uploaded") = "O"
                                 Press(f, "btnEdit")
