@@ -74,25 +74,6 @@ Public Class CashProcessAndReportListScreensTests
         excel.Quit()
     End Sub
 
-    ' Answers the next folder dialog (Mono's folder browser, a window of Windows Forms itself) with that folder.
-    Private Shared Sub ChooseFolder(ByVal folder As String)
-        Dim poll As New Timer With {.Interval = 50}
-        AddHandler poll.Tick, Sub()
-                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                      If Not open.Visible OrElse open.GetType().Assembly IsNot GetType(Form).Assembly Then Continue For
-                                      Dim tree As TreeView = AllControls(open).OfType(Of TreeView)().FirstOrDefault()
-                                      Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "OK")
-                                      If tree Is Nothing OrElse okButton Is Nothing Then Continue For
-                                      poll.Stop()
-                                      Dim dialog = CType(tree.GetType().GetField("parentDialog", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(tree), FolderBrowserDialog)
-                                      dialog.SelectedPath = folder
-                                      okButton.PerformClick()
-                                      Return
-                                  Next
-                              End Sub
-        poll.Start()
-    End Sub
-
     <Fact>
     Public Sub NorrotorCashProcessImportsPlacementsAndTodaysMaturitiesAndUploadsThem()
         SignIn()

@@ -180,6 +180,25 @@ Public Module UiDriver
         poll.Start()
     End Sub
 
+    ''' <summary>Answers the next folder dialog (Mono's folder browser, a window of Windows Forms itself) with that folder.</summary>
+    Public Sub ChooseFolder(ByVal folder As String)
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                      If Not open.Visible OrElse open.GetType().Assembly IsNot GetType(Form).Assembly Then Continue For
+                                      Dim tree As TreeView = AllControls(open).OfType(Of TreeView)().FirstOrDefault()
+                                      Dim okButton As Button = AllControls(open).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "OK")
+                                      If tree Is Nothing OrElse okButton Is Nothing Then Continue For
+                                      poll.Stop()
+                                      Dim dialog = CType(tree.GetType().GetField("parentDialog", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tree), FolderBrowserDialog)
+                                      dialog.SelectedPath = folder
+                                      okButton.PerformClick()
+                                      Return
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
+
     ''' <summary>Shows a dialog as its ribbon handler does (ShowDialog), signed in, while the step runs.</summary>
     Public Sub OpenDialog(ByVal dialog As Form, ByVal stepOnDialog As Action)
         SignIn()
