@@ -73,10 +73,10 @@ Public Class FormRRMailList
                     dr = dt.NewRow
                     dt.Rows.Add(dr)
                 Case "DELETE"
-                    ' The row handle is used as the index into the table. This holds only while
-                    ' the view is unsorted and unfiltered. With no focused row the handle is
-                    ' negative and RemoveAt throws.
-                    Dim i As Integer = grdV.FocusedRowHandle
+                    ' The focused row handle is turned into the row's index in the table, so the
+                    ' focused row is removed however the view is sorted or filtered. With no focused
+                    ' row the index is negative and RemoveAt throws.
+                    Dim i As Integer = grdV.GetDataSourceRowIndex(grdV.FocusedRowHandle)
                     dt.Rows.RemoveAt(i)
             End Select
             grd.RefreshDataSource()

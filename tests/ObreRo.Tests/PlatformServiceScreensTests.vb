@@ -278,6 +278,29 @@ Public Class PlatformServiceScreensTests
         Assert.Equal("audit@localhost", CStr(StoreRows("_RptMailList", "MailGroup", group & "N").Single()("Email")))
     End Sub
 
+    ' The mail group dialog: with the addresses sorted by the user (descending), Delete removes the
+    ' focused address and keeps the others.
+    <Fact>
+    Public Sub MailGroupDeleteInASortedGridRemovesTheFocusedAddress()
+        SignIn()
+        Dim left As String() = Nothing
+        Dim frmMail As New FormRRMailList
+        frmMail.init(False, Nothing, Nothing)
+        OpenDialog(frmMail, Sub()
+                                Dim emails As DataTable = CType(Find(Of GridControl)(frmMail, "grd").DataSource, DataTable)
+                                For Each address As String In {"a@localhost", "b@localhost", "c@localhost"}
+                                    emails.Rows.Add(address)
+                                Next
+                                Dim view = ViewOf(frmMail, "grd")
+                                view.Columns.ColumnByFieldName("Email").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                view.FocusedRowHandle = 0
+                                Dim table As DataGridView = Find(Of GridControl)(frmMail, "grd").Controls.OfType(Of DataGridView)().First()
+                                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {New KeyEventArgs(Keys.Delete)})
+                                left = emails.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Email"))).ToArray()
+                            End Sub)
+        Assert.Equal({"a@localhost", "b@localhost"}, left)
+    End Sub
+
     ' PORTFOLIO > Setting > Security Policy Settings: the security settings are listed as editors; a
     ' changed value saved once the question is answered Yes (SettingService) is shown when the screen
     ' opens again.
