@@ -445,15 +445,15 @@ Public Class UcRDFWDRollover
     Private Sub gvFWDRoll_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvFWDRoll.CellValueChanged
         Dim iRow As Integer
         Try
-            iRow = e.RowHandle
+            iRow = gvFWDRoll.GetDataSourceRowIndex(e.RowHandle)
 
             'order amount
             If e.Column.FieldName = "FVAdj" Then
 
-                ' Grid row handles are used directly as row indexes into DTFWDRoll, so this holds
-                ' only while the view shows table rows in their own order. Dependent fields are
-                ' written to the table, not through the view, so they do not raise this event
-                ' again. That is why FVAdj and OrderAmt can update each other without looping.
+                ' The edited row's handle is turned into its index in DTFWDRoll, so the same row
+                ' is updated however the view is sorted or filtered. Dependent fields are written
+                ' to the table, not through the view, so they do not raise this event again. That
+                ' is why FVAdj and OrderAmt can update each other without looping.
                 DTFWDRoll(iRow)("OrderAmt") = DTFWDRoll(iRow)("UnitFaceValue") + DTFWDRoll(iRow)("FVAdj")
             End If
             If e.Column.FieldName = "OrderAmt" Then

@@ -276,6 +276,36 @@ Public Class ScreensOfSblBillingsAndOverviewsTests
         Assert.Equal({listed, listed}, {afterSave, afterUpdate})
     End Sub
 
+    ' DERIVATIVE > Currency Forward Rollover: with the grid filtered to one forward, its FV
+    ' adjustment edited sets that forward's order amount (face value plus the adjustment).
+    <Fact>
+    Public Sub FwdRolloverEditInAFilteredGridSetsTheEditedForwardsOrderAmount()
+        SignIn()
+        Dim id As String = "FW" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        For Each i As Integer In {1, 2}
+            AppServer.Store.Insert("pGetCurFWDMaturityList", "qCurTrnID", id & i, "qCycle", "0", "qFundCode", "FUND04", "qStockCode", "USDMYR7", "qMasterID", id & "M" & i, "ExMaturityDate", New Date(2027, 1, 15), "MaturityDate", New Date(2027, 1, 15), "UnitFaceValue", 1000000D, "OrderAmt", 1000000D, "fTranRefPrice", 1.2D, "TranPrice", 0D, "SCNetProceed", 0D, "iCalcMethod", "1", "SettFlag", "0", "Uploaded", "F")
+        Next
+        Dim amount As Object = Nothing
+        Try
+            Dim _uc As New ObreRo.UcRDFWDRollover
+            OpenTab(_uc, "Currency Forward Rollover", Sub()
+                                                          Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(_uc, "gcFWDRoll")
+                                                          Dim gv = CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                          Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbCycle").SetMyValue("0")
+                                                          Find(Of FendarenControls.FendarenLookUpEdit)(_uc, "cmbFundCode").SetMyValue("FUND04")
+                                                          Press(_uc, "btnDLMaturity")
+                                                          gv.ActiveFilterString = "[qCurTrnID] = '" & id & "2'"
+                                                          gv.SetRowCellValue(0, "FVAdj", 50000D)
+                                                          amount = CType(grid.DataSource, DataTable).Select("qCurTrnID = '" & id & "2'").Single()("OrderAmt")
+                                                      End Sub)
+        Finally
+            For Each i As Integer In {1, 2}
+                AppServer.Store.Delete("pGetCurFWDMaturityList", "qCurTrnID", id & i)
+            Next
+        End Try
+        Assert.Equal(1050000D, Convert.ToDecimal(amount))
+    End Sub
+
     ' PORTFOLIO > Bond Coupon Capitalization: Load lists the bond's coupon income events; a picked
     ' event saved with no units is refused and stays picked; with units and price it is capitalised
     ' (a transaction of its amount joins the holding and the event shows capitalised); picked again
