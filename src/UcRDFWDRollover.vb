@@ -214,6 +214,9 @@ Public Class UcRDFWDRollover
     Private Function UpdateFWDMaturityAmt(ByRef r_sErrMsg As String) As Boolean
         Dim blnSucess As Boolean = False
 
+        ' Before a download, and after Clear or a save, the grid lists nothing, so there is nothing
+        ' to send and DTFWDRoll keeps its table for the val-code box.
+        If gcFWDRoll.DataSource Is Nothing Then Return True
         DTFWDRoll = CType(gcFWDRoll.DataSource, FendarenServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable)
         DTFWDRoll.AcceptChanges()
         For iRow As Integer = 0 To DTFWDRoll.Rows.Count - 1
@@ -254,6 +257,9 @@ Public Class UcRDFWDRollover
     Private Function SaveOrder(ByRef r_sErrMsg As String) As Boolean
         Dim blnSucess As Boolean = False
 
+        ' Before a download, and after Clear or a save, the grid lists nothing, so there is nothing
+        ' to send and DTFWDRoll keeps its table for the val-code box.
+        If gcFWDRoll.DataSource Is Nothing Then Return True
         DTFWDRoll = CType(gcFWDRoll.DataSource, FendarenServiceRef.RS_RadarDerivative.DsProDevFo.pGetCurFWDMaturityListDataTable)
         DTFWDRoll.AcceptChanges()
         ' Every selected row must pass all four checks before anything is sent. The first failure

@@ -306,6 +306,20 @@ Public Class ScreensOfSblBillingsAndOverviewsTests
         Assert.Equal(1050000D, Convert.ToDecimal(amount))
     End Sub
 
+    ' DERIVATIVE > Currency Forward Rollover: Save Order and Update Settlement pressed before any
+    ' download send nothing and show no error, and the val-code box still works after them.
+    <Fact>
+    Public Sub FwdRolloverButtonsPressedBeforeADownloadLeaveTheValCodeBoxWorking()
+        SignIn()
+        Dim _uc As New ObreRo.UcRDFWDRollover
+        OpenTab(_uc, "Currency Forward Rollover", Sub()
+                                                      Press(_uc, "btnSaveOrder")
+                                                      Press(_uc, "btnUpdSettleAmt")
+                                                      Find(Of DevExpress.XtraEditors.CheckEdit)(_uc, "chkValCode").Checked = True
+                                                  End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
     ' PORTFOLIO > Bond Coupon Capitalization: Load lists the bond's coupon income events; a picked
     ' event saved with no units is refused and stays picked; with units and price it is capitalised
     ' (a transaction of its amount joins the holding and the event shows capitalised); picked again
