@@ -673,9 +673,9 @@ Public Class FormUnitPricingDrill
             ' The period is open at the last valuation date and closed at the valuation date. A
             ' transaction accounted exactly on the last valuation date therefore belongs to the
             ' previous period. Single quotes in the fund code are doubled to keep the filter
-            ' literal intact. The dates are joined in their default string form for the current
-            ' culture.
-            Dim v_sQuery As String = "qFundCode = '" & Replace(v_sFundCode, "'", "''") & "' and AccDate > '" & v_dtLstValDate & "' and AccDate <= '" & v_dtValDate & "'"
+            ' literal intact. The dates are written in the culture-free ISO form
+            ' (yyyy-MM-ddTHH:mm:ss), so a day-first regional setting cannot swap day and month.
+            Dim v_sQuery As String = "qFundCode = '" & Replace(v_sFundCode, "'", "''") & "' and AccDate > '" & v_dtLstValDate.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' and AccDate <= '" & v_dtValDate.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
             Dim VarDataTable As New DataTable
 
             VarDataTable = FendarenServiceRef.FendarenServices.TransactionService.GetTransactionView(Nothing, Nothing, Nothing, Nothing, Nothing, 0, Nothing, Nothing, Nothing, 0, v_sQuery)

@@ -170,6 +170,25 @@ Public Class JoinedPricingScreensTests
         Assert.Equal(0.0125, Val(record("MngFeeRate")))
     End Sub
 
+    ' The pricing record's transaction drill-down (as GridCheckZeroAll's double-click creates it) on a
+    ' machine whose dates read day first: UPF6R1's period after 9 June 2031 up to 10 June lists the
+    ' transaction accounted on 10 June.
+    <Fact>
+    Public Sub TransactionDrillOnADayFirstMachineListsTheTransactionsOfThePeriod()
+        SignIn()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Dim drill As FormUnitPricingDrill
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            drill = New FormUnitPricingDrill("UPF6R1", #2031-06-10#, #2031-06-09#, "Transaction", "", 0, 1, 1, "MYR", "UPF6R1")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Dim drilled As String() = CType(drill.GridDrill.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Settle ID"))).ToArray()
+        drill.Dispose()
+        Assert.Equal({"UPF6S01"}, drilled)
+    End Sub
+
     ' UNIT PRICING > Process Unit Pricing > Change Date, Price Change and Update Dormant: a fund whose
     ' new date is taken, or whose record is closed, keeps its date; an open one is moved and listed
     ' at the new date; the price check mail lists the funds left on the old date; a dormant fund's
