@@ -265,13 +265,18 @@ Public Class UCRCSettlementAdjForMaturity
                     ' Each selected row is confirmed on its own. Answering No leaves the row
                     ' selected and unchanged.
                     If MsgBox(strConfirmToAdjustInterst & Chr(13) & Chr(10) & strTranID & objGridView.GetRowCellValue(i, "qEventTrxID") & Chr(13) & Chr(10) & strAdjustment & decInterest & Chr(13) & Chr(10) & strSettleAmount & dblAdjNewProcess & Chr(13) & Chr(10) & strUseAtOwnRisk, vbYesNo, strReAdjustConfirmation) = vbYes Then
-                        ' This runs before the position update. Only the position update's return
-                        ' value counts towards intCount.
-                        FendarenServices.RadarPortFolioService.UpdateSettlementTrnBySettleIDForCshMaturity(strSettleID, dblAdjNewProcess)
+                        ' The settlement and the position are updated in one TransactionScope,
+                        ' completed only when the position update answers True, so a position
+                        ' update that fails or answers False leaves the settlement as it was too.
+                        ' Only the position update's return value counts towards intCount.
+                        Using ts As New Transactions.TransactionScope
+                            FendarenServices.RadarPortFolioService.UpdateSettlementTrnBySettleIDForCshMaturity(strSettleID, dblAdjNewProcess)
 
-                        ' Passes the adjustment negated as income, plus the same
-                        ' face-plus-absolute-adjustment amount sent to the settlement.
-                        bResult = FendarenServices.RadarCashService.UpdatePostionTrnTranIncomeByEventID(objGridView.GetRowCellValue(i, "qEventTrxID"), objGridView.GetRowCellValue(i, "TranIncomeAdj") * -1, objGridView.GetRowCellValue(i, "UnitFaceValue") + Math.Abs(objGridView.GetRowCellValue(i, "TranIncomeAdj")), FendarenServiceRef.SecurityManager.CurrentUser.U_ID)
+                            ' Passes the adjustment negated as income, plus the same
+                            ' face-plus-absolute-adjustment amount sent to the settlement.
+                            bResult = FendarenServices.RadarCashService.UpdatePostionTrnTranIncomeByEventID(objGridView.GetRowCellValue(i, "qEventTrxID"), objGridView.GetRowCellValue(i, "TranIncomeAdj") * -1, objGridView.GetRowCellValue(i, "UnitFaceValue") + Math.Abs(objGridView.GetRowCellValue(i, "TranIncomeAdj")), FendarenServiceRef.SecurityManager.CurrentUser.U_ID)
+                            If bResult = True Then ts.Complete()
+                        End Using
                         ' bResult ends up holding the last confirmed row's result; the summary
                         ' message below depends on intCount.
                         If bResult = True Then intCount += 1 : bResult = True Else bResult = False
