@@ -92,8 +92,8 @@ Partial Public Class UcRPEQTDealEntryScr
                                     ("SEPARATE", sBroCode, sStockCode, dNetAmtSGD, 0, TxtSettCurrency.EditValue))
                 End If
 
-                ' Any selection other than "Purchase" is passed to the levy calculation as a sell.
-                sBuySell = IIf(CmbTranCode.SelectedItem = "Purchase", "B", "S")
+                ' Purchase and buy back are passed to the levy calculation as a buy, the others as a sell.
+                sBuySell = IIf(GetTrnCode() = "SP" Or GetTrnCode() = "SZ", "B", "S")
 
                 If TxtOtherFee.Tag <> "O" Then
                     ' When it is not overridden, the other fee is always reset to zero.
@@ -140,8 +140,8 @@ Partial Public Class UcRPEQTDealEntryScr
 
             ' With no transaction code, gross and net stay 0 and are written to the screen as 0.
             If GetTrnCode() <> "" Then
-                If GetTrnCode() = "SP" Or GetTrnCode() = "SY" Then
-                    ' For SP and SY the gross is negative, so fees deepen the outflow. For
+                If GetTrnCode() = "SP" Or GetTrnCode() = "SZ" Then
+                    ' For SP and SZ the gross is negative, so fees deepen the outflow. For
                     ' example, 1,000 × 2.50 with 10.00 in fees gives a net of -2,510.00. For other
                     ' codes the net is 2,490.00.
                     iValue = -1

@@ -14,9 +14,9 @@ Partial Public Class UcRPEQTDealEntryScr
             Dim intTrader As Integer = 1
             Dim dblNet As Double = 0
             If GetTrnCode() <> "" Then
-                ' SP and SY make only the gross amount negative. The fees below are still
+                ' SP and SZ make only the gross amount negative. The fees below are still
                 ' subtracted, so they lower the net on both sides of the deal.
-                If GetTrnCode() = "SP" Or GetTrnCode() = "SY" Then
+                If GetTrnCode() = "SP" Or GetTrnCode() = "SZ" Then
                     intTrader = -1
                 End If
                 ' An empty settlement currency skips all rounding. A Nothing value compares equal
@@ -54,7 +54,7 @@ Partial Public Class UcRPEQTDealEntryScr
             Dim intTrader As Integer = 1
             Dim dblNet As Double = 0
             If GetTrnCode() <> "" Then
-                If GetTrnCode() = "SP" Or GetTrnCode() = "SY" Then
+                If GetTrnCode() = "SP" Or GetTrnCode() = "SZ" Then
                     intTrader = -1
                 End If
                 If IsNothing(TxtSettCurrency.EditValue) Or TxtSettCurrency.EditValue = "" Then
