@@ -6,9 +6,10 @@ Imports FendarenServiceRef
 
 Public Class UCRPCashReservation
     ''' <summary>
-    ''' Business date that every reserve date is checked against. It starts as the cycle-0 date,
-    ''' Init reloads it, and picking a fund replaces it with that fund's cash-cycle date. Validation
-    ''' and Excel upload both use whichever value was set last.
+    ''' Business date that the reserve dates keyed on screen are checked against. It starts as the
+    ''' cycle-0 date, Init reloads it, and picking a fund replaces it with that fund's cash-cycle
+    ''' date. Validation uses whichever value was set last; the Excel upload checks each row against
+    ''' its own fund's date.
     ''' </summary>
     Dim dtBoBizDate As Date = FendarenServices.UtilityService.GetBoBizDate(0, 0)
     Private sGlobalCountryCode As String = FendarenServices.UtilityService.GetCompanySetting("GlobalCurrency")
@@ -323,14 +324,14 @@ Public Class UCRPCashReservation
                         GoTo CloseWorkbook
                     End If
 
-                    ' Rows are checked against dtBoBizDate as it stands, which is the date of the
-                    ' fund last chosen on screen, not of each row's fund.
-                    If startDate < dtBoBizDate Then
+                    ' Each row is checked against the business date of its own fund's cash cycle.
+                    Dim dtRowBizDate As Date = FendarenServices.UtilityService.GetBoBizDate(FendarenServices.UtilityService.GetCashCycle(fundCode, ""), 0)
+                    If startDate < dtRowBizDate Then
                         MessageBox.Show("Row " & iLoop.ToString() & ": " & strValidateReserveDateSmallerThanBizDate & vbNewLine & strValidateMsgReserveDateStartSmallerThanBizDate, strInvalidDate, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         GoTo CloseWorkbook
                     End If
 
-                    If endDate < dtBoBizDate Then
+                    If endDate < dtRowBizDate Then
                         MessageBox.Show("Row " & iLoop.ToString() & ": " & strValidateReserveDateSmallerThanBizDate & vbNewLine & strValidateMsgReserveDateEndSmallerThanBizDate, strInvalidDate, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         GoTo CloseWorkbook
                     End If
