@@ -182,6 +182,59 @@ Public Class ScreensOfContractNotesAndTransactionsTests
                                      End Sub)
     End Sub
 
+    ' The upload checks each row against the business date of its own fund's cash cycle: FUND05, on
+    ' the second cycle (business date a month before the first's), reserves from ten days before the
+    ' first cycle's date while FUND02 (first cycle) is the fund picked on screen.
+    <Fact>
+    Public Sub CashReservationUploadChecksEachRowAgainstItsOwnFundsBusinessDate()
+        SignIn()
+        Dim funds As DataTable = AppServer.Store.Table("aaAAAFundSdf")
+        Dim previous As Object = If(funds.Columns.Contains("FundCycle"), funds.Select().First(Function(r) AppServer.Store.Same(r("qFundCode"), "FUND05"))("FundCycle"), DBNull.Value)
+        Dim added As Boolean = Not funds.Columns.Contains("FundCycle")
+        Dim cycleHeld As Boolean = AppServer.Store.Find("qCycle", "_aaAAACycleSdf", "qCycle", 1) IsNot Nothing
+        Dim bizDateBefore As String = AppServer.Store.Find("BoBizDate", "_aaAAACycleSdf", "qCycle", 1)
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Dim sheetFile As String = "/tmp/h139-cashreservation-" & Guid.NewGuid().ToString("N") & ".xlsx"
+        Using book As New ClosedXML.Excel.XLWorkbook()
+            Dim sheet = book.Worksheets.Add("CSH")
+            sheet.Cell("A1").Value = "Fund"
+            sheet.Cell("A2").Value = "FUND05"
+            sheet.Cell("B2").Value = bizDate.AddDays(-10)
+            sheet.Cell("C2").Value = bizDate.AddDays(5)
+            sheet.Cell("D2").Value = 1000
+            sheet.Cell("E2").Value = "MYR"
+            sheet.Cell("F2").Value = "H139 upload"
+            book.SaveAs(sheetFile)
+        End Using
+        AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "FundCycle", 1)
+        AppServer.SdfStore.Upsert("_aaAAACycleSdf", 1, "qCycle", 1, "BoBizDate", bizDate.AddDays(-30))
+        Dim saved As DataRow() = Nothing
+        Dim savedFunds As String() = Nothing
+        Try
+            Dim oUC As New UCRPCashReservation
+            OpenTabCheckingLoad(oUC, "Cash Reservation", Sub()
+                                             Pick(oUC, "cmbFundCode", "FUND02")
+                                             ChooseFile(sheetFile)
+                                             Press(oUC, "btnExcelUpload")
+                                         End Sub)
+            saved = StoreRows("BoAAACashReservationTrn").Where(Function(r) Convert.ToString(r("Remarks")) = "H139 upload").ToArray()
+            savedFunds = saved.Select(Function(r) Convert.ToString(r("qFundCode"))).ToArray()
+        Finally
+            AppServer.SdfStore.Upsert("aaAAAFundSdf", 1, "qFundCode", "FUND05", "FundCycle", previous)
+            AppServer.SdfStore.Upsert("_aaAAACycleSdf", 1, "qCycle", 1, "BoBizDate", If(String.IsNullOrEmpty(bizDateBefore), CObj(DBNull.Value), bizDateBefore))
+            If added Then funds.Columns.Remove("FundCycle")
+            If Not cycleHeld Then AppServer.Store.Delete("_aaAAACycleSdf", "qCycle", 1)
+            If saved IsNot Nothing Then
+                For Each r As DataRow In saved
+                    r.Table.Rows.Remove(r)
+                Next
+            End If
+            IO.File.Delete(sheetFile)
+        End Try
+        Assert.DoesNotContain(Messages, Function(m) m.StartsWith("Row 2: "))
+        Assert.Equal({"FUND05"}, savedFunds)
+    End Sub
+
     <Fact>
     Public Sub GenerateCorporateEventListsTheDaysEventsGeneratesTheOneSelectedAndDeletesAnother()
         SignIn()
@@ -708,6 +761,29 @@ Public Class ScreensOfContractNotesAndTransactionsTests
                                                  GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(units, {EventArgs.Empty})
                                                  Assert.Equal(0D, CDec(otherFee.EditValue))
                                                  Assert.Equal(shownNet(-5000D), CDec(Find(Of CalcEdit)(oUC, "CalcNet").EditValue))
+                                             End Sub)
+    End Sub
+
+    ' A buy back pays out as a purchase does: 1,000 units at 2.50 gross -2,500.00, the fees taken
+    ' off that.
+    <Fact>
+    Public Sub EquityDealEntryCountsABuyBacksGrossAsAnOutflow()
+        SignIn()
+        Dim oUC As New UcRPEQTDealEntryScr
+        OpenTabCheckingLoad(oUC, "Equity Deal Entry Screen", Sub()
+                                                 Press(oUC, "BtnEntry")
+                                                 Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Buy Back"
+                                                 ListAndPick(oUC, "CmbFundCode", "FUND02")
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbFundCode"), {EventArgs.Empty})
+                                                 ListAndPick(oUC, "CmbStockCode", "5347")
+                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbStockCode"), {EventArgs.Empty})
+                                                 Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue = 1000D
+                                                 Dim price As TextEdit = Find(Of TextEdit)(oUC, "TxtPrice")
+                                                 price.EditValue = 2.5D
+                                                 GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(price, {EventArgs.Empty})
+                                                 Dim fees As Decimal = {"CalcBrokerageFee", "CalcClearingFee", "CalcStampDuty", "TxtOtherFee", "TxtGST", "TxtVATF", "TxtSalesTax", "TxtTransactionLevy"}.Sum(Function(n) CDec(Find(Of TextEdit)(oUC, n).EditValue))
+                                                 Assert.Equal(-2500D, CDec(Find(Of CalcEdit)(oUC, "CalcGross").EditValue))
+                                                 Assert.Equal(-2500D - fees, CDec(Find(Of CalcEdit)(oUC, "CalcNet").EditValue))
                                              End Sub)
     End Sub
 
