@@ -33,11 +33,11 @@ Partial Public Class UcRPTransferInOut
                             ' Transfer in lists every bond security not yet matured on the
                             ' accounting date. Transfer out lists only the selected fund's bond
                             ' holdings.
-                            QuickCMBLoad("BNDSECURITYPDF", v_ObjCmb, v_skey, "MaturityDate>='" & dtpAccDate.DateTime & "'", Nothing, Nothing, Nothing, 0, 0)
+                            QuickCMBLoad("BNDSECURITYPDF", v_ObjCmb, v_skey, "MaturityDate>='" & dtpAccDate.DateTime.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'", Nothing, Nothing, Nothing, 0, 0)
                         Else
                             ' The group by clause gives one entry per stock code, even when the
                             ' fund holds several lots.
-                            QuickCMBLoad("STOCKCODE", v_ObjCmb, v_skey, "MaturityDate>='" & dtpAccDate.DateTime & "'and qMasterFlag=1 and qProductType='BND' and qFundCode='" & Replace(cmbFundCode.Text, "'", "''") & "' group by qStockCode,StockName", Nothing, Nothing, Nothing, 0, 0)
+                            QuickCMBLoad("STOCKCODE", v_ObjCmb, v_skey, "MaturityDate>='" & dtpAccDate.DateTime.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'and qMasterFlag=1 and qProductType='BND' and qFundCode='" & Replace(cmbFundCode.Text, "'", "''") & "' group by qStockCode,StockName", Nothing, Nothing, Nothing, 0, 0)
                         End If
 
                     ElseIf rgProductType.SelectedIndex = 1 Then
@@ -53,8 +53,8 @@ Partial Public Class UcRPTransferInOut
                         Else
                             ' Money-market holdings going out must mature after the accounting
                             ' date and have been bought before it. The dates are joined as text in
-                            ' the current culture's format.
-                            QuickCMBLoad("STOCKCODE", v_ObjCmb, v_skey, "MaturityDate>'" & dtpAccDate.DateTime & "'and PurchaseDate < '" & dtpAccDate.DateTime & " 'and qMasterFlag=1 and qProductType='CSH' and qStockCode not like 'C%' and qFundCode='" & Replace(cmbFundCode.Text, "'", "''") & "' group by qStockCode,StockName", Nothing, Nothing, Nothing, 0, 0)
+                            ' the ISO 8601 form, which the database reads the same in any culture.
+                            QuickCMBLoad("STOCKCODE", v_ObjCmb, v_skey, "MaturityDate>'" & dtpAccDate.DateTime.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'and PurchaseDate < '" & dtpAccDate.DateTime.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'and qMasterFlag=1 and qProductType='CSH' and qStockCode not like 'C%' and qFundCode='" & Replace(cmbFundCode.Text, "'", "''") & "' group by qStockCode,StockName", Nothing, Nothing, Nothing, 0, 0)
                             ' The first holding is preselected. With no rows the index stays -1
                             ' and the user is told the fund has no holding.
                             cmbStockCode.ItemIndex = 0
