@@ -454,8 +454,8 @@ Public Class UcRProBuySell
                 drNewSecuritySdf.IDSource = 2
                 dtSecuritySdf.Rows.Add(drNewSecuritySdf)
 
-                ' The deal, the property detail row and the security master row are written inside
-                ' one TransactionScope. Services that enlist in the ambient transaction commit
+                ' The deal and, for a purchase, the property detail row and the security master row
+                ' are written inside one TransactionScope. Services that enlist in the ambient transaction commit
                 ' together only if ts.Complete is reached. Any exception before that point leaves
                 ' the scope uncompleted, so the enlisted work is rolled back.
                 Using ts As New Transactions.TransactionScope
@@ -478,8 +478,11 @@ Public Class UcRProBuySell
                             ' A refused deal writes nothing more and keeps the entry on the panel.
                             Exit Sub
                         End If
-                        FendarenServices.RadarPropertyService.Update_aaProSecurityPdf(dtProSecurityPdf)
-                        FendarenServices.SDFTranService.AddGeneralSecurity(dtSecuritySdf)
+                        ' Only a purchase brings a new property; a sale's holding is already on file.
+                        If sTranType = "PB" Then
+                            FendarenServices.RadarPropertyService.Update_aaProSecurityPdf(dtProSecurityPdf)
+                            FendarenServices.SDFTranService.AddGeneralSecurity(dtSecuritySdf)
+                        End If
 
                         ts.Complete()
                     Catch ex As Exception
@@ -517,7 +520,7 @@ Public Class UcRProBuySell
                 ' The FX source comes from the fund master for the selected fund. The text
                 ' returned is converted to Integer implicitly.
                 sFXSource = FendarenServices.UtilityService.GetDesc("FXSource", "aaAAAFundSdf", "qFundCode", Me.CmbFundCode.Text, "")
-                Me.TxtExchangeRate.Text = FormatNumber(FendarenServices.UtilityService.GetExchangeRate(dtBoBizDate, Me.TxtFundCurrency.text, Me.CmbFunCurrency.Text, iBID, "T", 1, "", "", sFXSource), 2, TriState.False, , True)
+                Me.TxtExchangeRate.Text = FormatNumber(FendarenServices.UtilityService.GetExchangeRate(dtBoBizDate, Me.TxtFundCurrency.text, Me.CmbFunCurrency.Text, iBID, "T", 1, "", "", sFXSource), 12, TriState.False, , True)
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then

@@ -1653,4 +1653,126 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Assert.DoesNotContain(MainMdl.MYLanguage.Str_RecordSaved, Messages)
         Assert.Contains(Messages, Function(m) m.StartsWith(MainMdl.MYLanguage.Str_NoHolding & "FUND02*5347"))
     End Sub
+
+    ' Portfolio > Bond Transfer In and Out: on a machine whose dates read day first, a transfer in on
+    ' 4 March 2027 lists the bond maturing on 31 March 2027 and not one that matured in June 2026.
+    <Fact>
+    Public Sub BondTransferInOnADayFirstMachineListsTheBondsNotYetMatured()
+        SignIn()
+        Dim bonds As DataTable = AppServer.Store.Table("aaBndSecurityPdf")
+        Dim matured As DataRow = bonds.NewRow()
+        matured("qStockCode") = "MGS2026X"
+        matured("StockName") = "Matured test bond"
+        matured("MaturityDate") = AppServer.Store.Text(New Date(2026, 6, 30))
+        bonds.Rows.Add(matured)
+        Dim uc As New UcRPTransferInOut
+        Dim listed As List(Of String) = Nothing
+        Try
+            OpenTab(uc, "Bond Transfer In and Out", Sub()
+                                                        uc.rgProductType.SelectedIndex = 0
+                                                        uc.rgTransferType.SelectedIndex = 0
+                                                        uc.dtpAccDate.DateTime = New Date(2027, 3, 4)
+                                                        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                                                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                                                        Try
+                                                            uc.cmbStockCode.PerformClick(uc.cmbStockCode.Properties.Buttons.Cast(Of DevExpress.XtraEditors.Controls.EditorButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo))
+                                                            uc.cmbStockCode.ClosePopup()
+                                                        Finally
+                                                            Threading.Thread.CurrentThread.CurrentCulture = culture
+                                                        End Try
+                                                        listed = CType(uc.cmbStockCode.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qStockCode"))).ToList()
+                                                    End Sub)
+        Finally
+            bonds.Rows.Remove(matured)
+        End Try
+        Assert.Contains("MGS2027", listed)
+        Assert.DoesNotContain("MGS2026X", listed)
+    End Sub
+
+    ' Property > Buy | Sell: a sale of a held property, after a new code was typed while buying, books
+    ' the sale and adds no property or security under the code typed.
+    <Fact>
+    Public Sub PropertySaleAddsNoPropertyUnderTheCodeTypedWhileBuying()
+        SignIn()
+        Dim held As String = "PH" & DateTime.Now.ToString("HHmmssfff")
+        Dim typed As String = "PT" & DateTime.Now.ToString("HHmmssfff")
+        Dim positions As DataTable = AppServer.Store.Table("BoAAAPositionMstHst")
+        Dim holding As DataRow = positions.NewRow()
+        holding("qMasterID") = "M" & held
+        holding("qFundCode") = "FUND01"
+        holding("qStockCode") = held
+        holding("qProductType") = "PRO"
+        holding("UnitFaceValue") = "1"
+        positions.Rows.Add(holding)
+        Dim uc As New UcRProBuySell
+        Dim written As Integer() = Nothing
+        Try
+            OpenTab(uc, "BUY | SELL", Sub()
+                                          uc.CmbFundCode.SetMyValue("FUND01")
+                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                          uc.CmbTranMode.SelectedIndex = 0
+                                          uc.TxtStockCode.Text = typed
+                                          uc.TxtPropertyName.Text = "Menara Typed"
+                                          uc.TxtDesc.Text = "Office tower"
+                                          uc.CmbCountry.SetMyValue("MY")
+                                          uc.CmbFunCurrency.SetMyValue("MYR")
+                                          uc.CmbPropertyType.SetMyValue("COMM")
+                                          uc.TxtAddress.Text = "3 Jalan Test, Kuala Lumpur"
+                                          uc.TxtLocationCode.Text = "KL01"
+                                          uc.TxtLocationRating.Text = "A"
+                                          uc.CmbTranMode.SelectedIndex = 1
+                                          uc.CmbStockCode.SetMyValue(held)
+                                          uc.TxtCostSC.Text = "900000"
+                                          uc.TxtExchangeRate.Text = "1"
+                                          uc.TxtCommission.Text = "0"
+                                          uc.TxtStampDuty.Text = "0"
+                                          uc.TxtTaxes.Text = "0"
+                                          uc.TxtOtherExpenses.Text = "0"
+                                          uc.TxtRealisedGain.Text = "0"
+                                          uc.TxtFXGain.Text = "0"
+                                          uc.TxtRemark.Text = "Sold"
+                                          uc.CmbCP.SetMyValue("BRK01")
+                                          uc.BtnSave.PerformClick()
+                                          written = {AppServer.Store.Table("BoAAAPositionTrn").Select("qStockCode = '" & held & "' AND qTrnCode = 'PS'").Length,
+                                                     AppServer.Store.Table("aaProSecurityPdf").Select("qStockCode = '" & typed & "'").Length,
+                                                     AppServer.Store.Table("aaAAASecuritySdf").Select("qStockCode = '" & typed & "'").Length}
+                                      End Sub)
+        Finally
+            For Each table As String In {"aaProSecurityPdf", "aaAAASecuritySdf", "BoAAAPositionMstHst", "BoAAAPositionTrn"}
+                AppServer.Store.Delete(table, "qStockCode", held)
+                AppServer.Store.Delete(table, "qStockCode", typed)
+            Next
+        End Try
+        Assert.Equal({1, 0, 0}, written)
+    End Sub
+
+    ' Property > Buy | Sell: the functional currency picked brings the rate from the fund's currency to
+    ' it in full, to twelve decimals (shown without a leading zero, as the screen shows amounts).
+    <Fact>
+    Public Sub PropertyExchangeRateIsShownToTwelveDecimals()
+        SignIn()
+        Dim rates As DataTable = AppServer.Store.Table("aaAAACurrencyRateSdf")
+        Dim rate As DataRow = rates.NewRow()
+        rate("qCommodityCurrID") = "MYR"
+        rate("qPriceCurrID") = "USD"
+        rate("BuyRate") = "0.2345678"
+        rate("SellRate") = "0.2345678"
+        rate("CurrencyDate") = AppServer.Store.Text(New Date(2000, 1, 3))
+        rates.Rows.Add(rate)
+        Dim uc As New UcRProBuySell
+        Dim shown As String = Nothing
+        Try
+            OpenTab(uc, "BUY | SELL", Sub()
+                                          uc.CmbFundCode.SetMyValue("FUND01")
+                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                          uc.CmbTranMode.SelectedIndex = 0
+                                          uc.CmbFunCurrency.SetMyValue("USD")
+                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFunCurrency, {EventArgs.Empty})
+                                          shown = uc.TxtExchangeRate.Text
+                                      End Sub)
+        Finally
+            rates.Rows.Remove(rate)
+        End Try
+        Assert.Equal(".234567800000", shown)
+    End Sub
 End Class
