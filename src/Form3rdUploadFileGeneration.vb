@@ -41,7 +41,8 @@ Public Class Form3rdUploadFileGeneration
                     arParam = Split(dtSetting(0).Param, "|")
                     arAutoValue = Split(dtSetting(0).AutoValue, "|")
                     arCaption = Split(dtSetting(0).CaptionValue, "|")
-                    arDefValue = Split(dtSetting(0).DefValue, "/")
+                    ' Defaults are "|"-separated; a setting saved with "/" between them is still read so.
+                    arDefValue = Split(dtSetting(0).DefValue, If(arParam.Length > 1 AndAlso InStr(dtSetting(0).DefValue, "|") = 0, "/", "|"))
                     If arParam.Length > 0 Then
                         For n = 0 To arParam.Length - 1
                             sDataType = "TEXTBOX"

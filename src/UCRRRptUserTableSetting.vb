@@ -47,7 +47,7 @@ Public Class UCRRRptUserTableSetting
         For Each v_row In v_DT.Rows
             str_Param = str_Param & "|" & v_row("Param").ToString & "," & v_row("Type").ToString
             str_AutoValue = str_AutoValue & "|" & v_row("AutoValue").ToString
-            str_DefValue = str_DefValue & "/" & v_row("DefValue").ToString
+            str_DefValue = str_DefValue & "|" & v_row("DefValue").ToString
             str_CaptionValue = str_CaptionValue & "|" & v_row("CaptionValue").ToString
 
         Next
@@ -100,7 +100,9 @@ Public Class UCRRRptUserTableSetting
 
             Dim v_AutoValueSplit As String() = Split(set1.Item(0).AutoValue, "|")
 
-            Dim v_Path As String() = Split(set1.Item(0).DefValue, "/")
+            ' Defaults are kept "|"-separated, as a default (a date) may hold "/"; a setting saved
+            ' with "/" between its defaults (no "|" in it, more than one parameter) is read that way.
+            Dim v_Path As String() = Split(set1.Item(0).DefValue, If(v_ParamSplit.Length > 1 AndAlso InStr(set1.Item(0).DefValue, "|") = 0, "/", "|"))
             Dim v_caption As String() = Split(set1.Item(0).CaptionValue, "|")
             Dim v_template As String() = Split(set1.Item(0).TemplatePath, "/")
             Dim v_QueryCMBProcName As String() = Split(set1.Item(0).qProcName, ",")

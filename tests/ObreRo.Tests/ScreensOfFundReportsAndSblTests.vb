@@ -670,6 +670,41 @@ Public Class ScreensOfFundReportsAndSblTests
         Assert.Equal(1, rowsAfter)
     End Sub
 
+    ' REPORT > DataSource Setting: a parameter's default date holding "/" comes back whole on the
+    ' parameter it was given to, and the next parameter keeps its own default.
+    <Fact>
+    Public Sub DataSourceSettingKeepsADefaultDateWithSlashesOnItsParameter()
+        SignIn()
+        Dim procName As String = "pExpD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim UC As New UCRRRptUserTableSetting
+        Dim shown As New Dictionary(Of String, String)
+        OpenTab(UC, "Datasource Setting",
+                Sub()
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbProcName").SetMyValue(procName)
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "CmbProcType").SetMyValue("E")
+                    Find(Of DevExpress.XtraEditors.MemoEdit)(UC, "MemoQuery").EditValue = "SELECT * FROM BoAAAPositionMst WHERE PosDate = @AsAt AND qFundCode = @Fund"
+                    Press(UC, "btnReadParam")
+                    Dim view As GridView = ViewOf(UC, "grdMst")
+                    view.SetRowCellValue(ShownIn(view, "Param").IndexOf("@AsAt"), "DefValue", "31/12/2025")
+                    view.SetRowCellValue(ShownIn(view, "Param").IndexOf("@Fund"), "DefValue", "FUND01")
+                    Answers.Enqueue(DialogResult.Yes)
+                    Press(UC, "btnSave")
+                    Dim waited As Stopwatch = Stopwatch.StartNew()
+                    While StoreRows("aaAAARptUserRptProcSetting", "qProcName", procName).Length = 0 AndAlso waited.ElapsedMilliseconds < 10000
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(20)
+                    End While
+
+                    Find(Of FendarenControls.FendarenLookUpEdit)(UC, "cmbProcName").SetMyValue(procName)
+                    Dim params As List(Of String) = ShownIn(view, "Param")
+                    For Each param As String In params
+                        shown(param) = CStr(view.GetRowCellValue(params.IndexOf(param), "DefValue"))
+                    Next
+                End Sub)
+        Assert.Equal("31/12/2025", shown("@AsAt"))
+        Assert.Equal("FUND01", shown("@Fund"))
+    End Sub
+
     ' CASH > Money Market Report Printing: Load lists each fund's cash flow for the business date, with
     ' the cash available and the closing bank balance. On the placement page, Load lists the placements
     ' with the financial institution chosen, with their principal and interest and the interest due.
