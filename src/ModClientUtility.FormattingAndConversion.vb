@@ -246,7 +246,8 @@ Partial Module ModClientUtility
         For col = 0 To v_DT.Rows.Count - 1
             Dim newRow As DataRow = vnewDT.NewRow()
             For col1 = 0 To v_DT.Columns.Count - 1
-                newRow(col1) = v_DT(col)(col1)
+                ' A computed (expression) column is read-only; the copy works its value out again.
+                If v_DT.Columns(col1).Expression = "" Then newRow(col1) = v_DT(col)(col1)
             Next
             vnewDT.Rows.Add(newRow)
         Next
