@@ -17,49 +17,52 @@ Partial Public Class UcRSOrderAmendment
             Dim dDealerTransactionLimit As Double
             Dim dDealerTransactionLimit_Value As Double
             Dim dCurrentFundHoldingValue As Double
+            ' The edited row's place in DT: the row handle is its place on screen, which differs
+            ' once the grid is sorted or filtered.
+            Dim iRow As Integer = GridView.GetDataSourceRowIndex(e.RowHandle)
             If IsDBNull(e.Value) = False Then
                 If e.Column.Name = "GvColQuantity" Then
                     ' A sell may not amend a fund's quantity above what the fund currently holds.
                     ' The quantity is reset to 0, and no other check runs.
-                    If DT(e.RowHandle)("Quantity") > DT(e.RowHandle)("CurrentHolding") And m_sBuySell.ToUpper = "SELL" Then
+                    If DT(iRow)("Quantity") > DT(iRow)("CurrentHolding") And m_sBuySell.ToUpper = "SELL" Then
                         MessageBox.Show(MYLanguage.Str_QuantityMoreThanHolding, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        DT(e.RowHandle)("Quantity") = 0
+                        DT(iRow)("Quantity") = 0
                         Return
                     End If
 
                     ' Pooled fund allocation skips the dealer-limit and rule-maximum checks but
                     ' still applies lot rounding.
                     If Not bPoolFundAllocation Then
-                        RefreshDealerLimit_SingleRow(DT(GridView.FocusedRowHandle)("qFundCode").ToString, CmbBroker.Text, DT(GridView.FocusedRowHandle)("ERate"), dDealerTransactionLimit, dDealerTransactionLimit_Value)
+                        RefreshDealerLimit_SingleRow(DT(iRow)("qFundCode").ToString, CmbBroker.Text, DT(iRow)("ERate"), dDealerTransactionLimit, dDealerTransactionLimit_Value)
                         ' The pending order already uses part of the dealer limit, so its own
                         ' OrderQty is added back. The amended quantity then replaces it instead of
                         ' being counted twice.
-                        dDealerTransactionLimit = dDealerTransactionLimit + DT(e.RowHandle)("OrderQty")
+                        dDealerTransactionLimit = dDealerTransactionLimit + DT(iRow)("OrderQty")
                         ' The order's existing cost, divided by its ExchgRateSF and rounded to 2
                         ' places, is added back to the value limit in the same way.
-                        dDealerTransactionLimit_Value = dDealerTransactionLimit_Value + Math.Round((DT(e.RowHandle)("OrderCost") / DT(e.RowHandle)("ExchgRateSF")), 2, MidpointRounding.AwayFromZero)
+                        dDealerTransactionLimit_Value = dDealerTransactionLimit_Value + Math.Round((DT(iRow)("OrderCost") / DT(iRow)("ExchgRateSF")), 2, MidpointRounding.AwayFromZero)
                         If e.Value > dDealerTransactionLimit Then
                             MessageBox.Show("Dealer Transaction Limit (UNIT) Breached." & vbNewLine & "Limit Available: " & FormatNumber(dDealerTransactionLimit.ToString, 2, TriState.False, TriState.UseDefault, TriState.True) & vbNewLine & _
                                             "Total Transaction Amount: " & FormatNumber(Math.Abs(e.Value).ToString, 2, TriState.False, TriState.UseDefault, TriState.True).ToString & vbNewLine & _
                                             "To proceed, please Request for Additional Limit or Reduce Total Transaction Amount.", MYLanguage.Str_BreachDetected, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                            DT(e.RowHandle)("Quantity") = 0
+                            DT(iRow)("Quantity") = 0
                             Return
                         ElseIf e.Value > Math.Round((dDealerTransactionLimit_Value / TxtPrice.Text), 2, MidpointRounding.AwayFromZero) Then
                             MessageBox.Show("Dealer Transaction Limit (VALUE) Breached." & vbNewLine & "Limit Available: " & FormatNumber(Math.Round((dDealerTransactionLimit_Value / TxtPrice.Text), 2, MidpointRounding.AwayFromZero).ToString, 2, TriState.True, TriState.UseDefault, TriState.True) & vbNewLine & _
                                             "Total Transaction Amount: " & FormatNumber(Math.Abs(e.Value).ToString, 2, TriState.False, TriState.UseDefault, TriState.True).ToString & vbNewLine & _
                                             "To proceed, please Request for Additional Limit or Reduce Total Transaction Amount.", MYLanguage.Str_BreachDetected, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                            DT(e.RowHandle)("Quantity") = 0
+                            DT(iRow)("Quantity") = 0
                             Return
-                        ElseIf DT(e.RowHandle)("Quantity") > DT(e.RowHandle)("RuleMax") Then
-                            MessageBox.Show(MYLanguage.Str_BreachNotAllowOrderAmendment, MYLanguage.Str_BreachRuleMaximun & DT(e.RowHandle)("RuleMax"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                            DT(e.RowHandle)("Quantity") = 0
+                        ElseIf DT(iRow)("Quantity") > DT(iRow)("RuleMax") Then
+                            MessageBox.Show(MYLanguage.Str_BreachNotAllowOrderAmendment, MYLanguage.Str_BreachRuleMaximun & DT(iRow)("RuleMax"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            DT(iRow)("Quantity") = 0
                             Return
                         End If
                         ' Lot rounding happens only after every limit check passes. A rejected
                         ' edit leaves the quantity at 0, not a rounded value.
-                        DT(e.RowHandle)("Quantity") = OrderLotRounding(CmbStock.Text, e.Value, False)
+                        DT(iRow)("Quantity") = OrderLotRounding(CmbStock.Text, e.Value, False)
                     Else
-                        DT(e.RowHandle)("Quantity") = OrderLotRounding(CmbStock.Text, e.Value, False)
+                        DT(iRow)("Quantity") = OrderLotRounding(CmbStock.Text, e.Value, False)
                     End If
 
                     RefreshDailyThreshold()
@@ -67,13 +70,13 @@ Partial Public Class UcRSOrderAmendment
                 If e.Column.Name = "GvColERate" Then
                     If Not bPoolFundAllocation Then
                         dCurrentFundHoldingValue = 0
-                        Dim i As Integer = FendarenServices.UtilityService.GetDesc("SettlementLeg", "aaAAAExchangeSdf", "qExchgCode", FendarenServices.UtilityService.GetDesc("Exchange", "aaEqtSecurityPdf", "qEqtLink", DT(e.RowHandle)("qStockCode").ToString, ""), "")
+                        Dim i As Integer = FendarenServices.UtilityService.GetDesc("SettlementLeg", "aaAAAExchangeSdf", "qExchgCode", FendarenServices.UtilityService.GetDesc("Exchange", "aaEqtSecurityPdf", "qEqtLink", DT(iRow)("qStockCode").ToString, ""), "")
 
 
                         Dim D_trncode As String = ""
                         ' Only qTrnCode "SP" is treated as a buy for the limit engine. Every other
                         ' code is treated as a sell.
-                        If DT(e.RowHandle)("qTrnCode") = "SP" Then
+                        If DT(iRow)("qTrnCode") = "SP" Then
                             D_trncode = "B"
                         Else
                             D_trncode = "S"
@@ -84,13 +87,13 @@ Partial Public Class UcRSOrderAmendment
                         ' The limit engine's figure excludes what this pending order already uses.
                         ' Adding its quantity times price, divided by ExchgRateSF, back in gives
                         ' the room this order can be amended into.
-                        dDealerTransactionLimit_Value = FendarenServices.LimitEngineService.GetLimit(bFoundActiveSetupRules, DT(e.RowHandle)("qFundCode").ToString, DT(e.RowHandle)("qStockCode").ToString, D_trncode, "O", i, 1, dCurrentFundHoldingValue) + (DT(e.RowHandle)("OrderQty") * DT(e.RowHandle)("OrderPrice") / DT(e.RowHandle)("ExchgRateSF").ToString)
-                        dCurrentFundHoldingValue = dCurrentFundHoldingValue + (DT(e.RowHandle)("OrderQty") * DT(e.RowHandle)("OrderPrice") / DT(e.RowHandle)("ExchgRateSF").ToString)
+                        dDealerTransactionLimit_Value = FendarenServices.LimitEngineService.GetLimit(bFoundActiveSetupRules, DT(iRow)("qFundCode").ToString, DT(iRow)("qStockCode").ToString, D_trncode, "O", i, 1, dCurrentFundHoldingValue) + (DT(iRow)("OrderQty") * DT(iRow)("OrderPrice") / DT(iRow)("ExchgRateSF").ToString)
+                        dCurrentFundHoldingValue = dCurrentFundHoldingValue + (DT(iRow)("OrderQty") * DT(iRow)("OrderPrice") / DT(iRow)("ExchgRateSF").ToString)
                         ' Value becomes units through the per-unit price in fund terms, rounded to
                         ' 4 places. For example, a limit of 50,000 at price 10 and ERate 4 gives
                         ' 50,000 / 2.5 = 20,000 units.
-                        Dim dDealerTransactionLimit_Unit As Double = dDealerTransactionLimit_Value / Math.Round((TxtPrice.Text / DT(e.RowHandle)("ERate").ToString), 4, MidpointRounding.AwayFromZero)
-                        Dim dCurrentFundHoldingValue_Unit As Double = dCurrentFundHoldingValue / Math.Round((TxtPrice.Text / DT(e.RowHandle)("ERate").ToString), 4, MidpointRounding.AwayFromZero)
+                        Dim dDealerTransactionLimit_Unit As Double = dDealerTransactionLimit_Value / Math.Round((TxtPrice.Text / DT(iRow)("ERate").ToString), 4, MidpointRounding.AwayFromZero)
+                        Dim dCurrentFundHoldingValue_Unit As Double = dCurrentFundHoldingValue / Math.Round((TxtPrice.Text / DT(iRow)("ERate").ToString), 4, MidpointRounding.AwayFromZero)
                         ' A limit already exceeded is shown as 0 units rather than a negative
                         ' maximum.
                         If dDealerTransactionLimit_Unit < 0 Then dDealerTransactionLimit_Unit = 0
@@ -98,27 +101,27 @@ Partial Public Class UcRSOrderAmendment
 
                         ' Truncating rounds the unit caps down, so a fractional unit never pushes
                         ' the value past the limit.
-                        DT(e.RowHandle)("RuleMax") = Math.Truncate((dDealerTransactionLimit_Unit))
-                        DT(e.RowHandle)("Threshold") = Math.Truncate((dCurrentFundHoldingValue_Unit))
+                        DT(iRow)("RuleMax") = Math.Truncate((dDealerTransactionLimit_Unit))
+                        DT(iRow)("Threshold") = Math.Truncate((dCurrentFundHoldingValue_Unit))
 
                         ' For a sell with no active limit rules, a zero maximum falls back to the
                         ' current holding. With active rules, a zero stays zero.
-                        If DT(e.RowHandle)("RuleMax") = 0 And D_trncode = "S" Then
+                        If DT(iRow)("RuleMax") = 0 And D_trncode = "S" Then
                             If bFoundActiveSetupRules = False Then
-                                DT(e.RowHandle)("RuleMax") = DT(e.RowHandle)("CurrentHolding")
+                                DT(iRow)("RuleMax") = DT(iRow)("CurrentHolding")
                             End If
                         End If
 
-                        If DT(e.RowHandle)("Threshold") = 0 And D_trncode = "S" Then
+                        If DT(iRow)("Threshold") = 0 And D_trncode = "S" Then
                             If bFoundActiveSetupRules = False Then
-                                DT(e.RowHandle)("Threshold") = DT(e.RowHandle)("CurrentHolding")
+                                DT(iRow)("Threshold") = DT(iRow)("CurrentHolding")
                             End If
                         End If
 
                         ' TPercent is the fund's current percentage plus this order's share of
                         ' fund value. For example, CPercent 2, quantity 1,000, price 10, ERate 1
                         ' and FundValue 1,000,000 gives 2 + 1 = 3.
-                        DT(e.RowHandle)("TPercent") = DT(e.RowHandle)("CPercent") + ((DT(e.RowHandle)("Quantity").ToString * (TxtPrice.Text / DT(e.RowHandle)("ERate").ToString)) * 100 / DT(e.RowHandle)("FundValue").ToString)
+                        DT(iRow)("TPercent") = DT(iRow)("CPercent") + ((DT(iRow)("Quantity").ToString * (TxtPrice.Text / DT(iRow)("ERate").ToString)) * 100 / DT(iRow)("FundValue").ToString)
                     End If
                 End If
 

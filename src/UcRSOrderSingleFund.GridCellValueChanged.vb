@@ -17,6 +17,9 @@ Partial Public Class UcRSOrderSingleFund
     Private Sub GridView_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView.CellValueChanged
 
         DT = GridOrder.DataSource
+        ' The edited row's place in DT: the row handle is its place on screen, which differs once
+        ' the grid is sorted or filtered.
+        Dim iRow As Integer = GridView.GetDataSourceRowIndex(e.RowHandle)
         ' The side is read once, before any branch runs. The market value at the end uses this
         ' value even if a branch later overwrites the BuySell cell.
         Dim strBuySell As String = GridView.GetRowCellValue(e.RowHandle, "BuySell")
@@ -53,49 +56,49 @@ Partial Public Class UcRSOrderSingleFund
 
 
             'is Veto
-            If DT(e.RowHandle)("Veto").ToString <> "True" Then
+            If DT(iRow)("Veto").ToString <> "True" Then
                 ' On this branch the order is cancelled. The quantity goes to zero and the target
                 ' falls back to the current percent, so the row carries no change.
                 Call MessageBox.Show(MainMdl.MYLanguage.Str_VetoDetected, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                DT(e.RowHandle)("OrderQty") = 0
-                DT(e.RowHandle)("TPercent") = DT(e.RowHandle)("CPercent")
+                DT(iRow)("OrderQty") = 0
+                DT(iRow)("TPercent") = DT(iRow)("CPercent")
 
             Else 'Not Veto
                 'Check sell quantity more than current holding
-                If (CDbl(DT(e.RowHandle)("OrderQty")) > CDbl(DT(e.RowHandle)("CurrentHolding"))) And DT(e.RowHandle)("BuySell").ToString = "SELL" Then
+                If (CDbl(DT(iRow)("OrderQty")) > CDbl(DT(iRow)("CurrentHolding"))) And DT(iRow)("BuySell").ToString = "SELL" Then
                     ' Only sells are capped by the current holding. A buy quantity has no upper
                     ' check here.
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_QuantityMoreThanHolding, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    DT(e.RowHandle)("OrderQty") = 0
-                    DT(e.RowHandle)("TPercent") = DT(e.RowHandle)("CPercent")
+                    DT(iRow)("OrderQty") = 0
+                    DT(iRow)("TPercent") = DT(iRow)("CPercent")
                 Else
 
                     ' Lots are truncated toward zero and never rounded up. With option 1, 1250
                     ' becomes 1200; with option 2 it becomes 1000, and 999 becomes 0. Any other
                     ' option leaves the quantity as typed.
                     If m_iRoundOpt = 1 Then
-                        DT(e.RowHandle)("OrderQty") = Math.Truncate(DT(e.RowHandle)("OrderQty").ToString() / 100) * 100
+                        DT(iRow)("OrderQty") = Math.Truncate(DT(iRow)("OrderQty").ToString() / 100) * 100
                     ElseIf m_iRoundOpt = 2 Then
-                        DT(e.RowHandle)("OrderQty") = Math.Truncate(DT(e.RowHandle)("OrderQty").ToString() / 1000) * 1000
+                        DT(iRow)("OrderQty") = Math.Truncate(DT(iRow)("OrderQty").ToString() / 1000) * 1000
                     End If
 
-                    If DT(e.RowHandle)("BuySell").ToString = "BUY" Then
+                    If DT(iRow)("BuySell").ToString = "BUY" Then
                         ' A zero fund value would divide by zero below, so the target is set to 0
                         ' instead.
                         If TxtFundValue.Text = 0 Then
-                            DT(e.RowHandle)("TPercent") = 0
+                            DT(iRow)("TPercent") = 0
                         Else
                             ' Price / ERate converts the unit price into fund currency. For
                             ' example, 1000 units at price 50 with ERate 2 is 25,000; on a fund of
                             ' 1,000,000 that adds 2.5 points to the current percent.
-                            DT(e.RowHandle)("TPercent") = (CDbl(DT(e.RowHandle)("CPercent")) + (DT(e.RowHandle)("OrderQty").ToString() * (DT(e.RowHandle)("Price").ToString() / DT(e.RowHandle)("ERate").ToString()) * 100 / TxtFundValue.Text))
+                            DT(iRow)("TPercent") = (CDbl(DT(iRow)("CPercent")) + (DT(iRow)("OrderQty").ToString() * (DT(iRow)("Price").ToString() / DT(iRow)("ERate").ToString()) * 100 / TxtFundValue.Text))
                         End If
                     Else
                         If TxtFundValue.Text = 0 Then
-                            DT(e.RowHandle)("TPercent") = 0
+                            DT(iRow)("TPercent") = 0
                         Else
                             ' A sell takes the same fund-currency amount off the current percent.
-                            DT(e.RowHandle)("TPercent") = (CDbl(DT(e.RowHandle)("CPercent")) - (DT(e.RowHandle)("OrderQty").ToString() * (DT(e.RowHandle)("Price").ToString() / DT(e.RowHandle)("ERate").ToString()) * 100 / TxtFundValue.Text))
+                            DT(iRow)("TPercent") = (CDbl(DT(iRow)("CPercent")) - (DT(iRow)("OrderQty").ToString() * (DT(iRow)("Price").ToString() / DT(iRow)("ERate").ToString()) * 100 / TxtFundValue.Text))
                         End If
                     End If
 
@@ -103,37 +106,37 @@ Partial Public Class UcRSOrderSingleFund
                     ' Brokers before it and after it are set to 0. If none of the five is valid,
                     ' the order is cancelled.
                     If CheckValidBroker(CmbFundCode.Text, 1) Then
-                        DT(e.RowHandle)("Broker1") = DT(e.RowHandle)("OrderQty")
-                        DT(e.RowHandle)("Broker2") = 0
-                        DT(e.RowHandle)("Broker3") = 0
-                        DT(e.RowHandle)("Broker4") = 0
-                        DT(e.RowHandle)("Broker5") = 0
+                        DT(iRow)("Broker1") = DT(iRow)("OrderQty")
+                        DT(iRow)("Broker2") = 0
+                        DT(iRow)("Broker3") = 0
+                        DT(iRow)("Broker4") = 0
+                        DT(iRow)("Broker5") = 0
                     Else
-                        DT(e.RowHandle)("Broker1") = 0
+                        DT(iRow)("Broker1") = 0
                         If CheckValidBroker(CmbFundCode.Text, 2) Then
-                            DT(e.RowHandle)("Broker2") = DT(e.RowHandle)("OrderQty")
-                            DT(e.RowHandle)("Broker3") = 0
-                            DT(e.RowHandle)("Broker4") = 0
-                            DT(e.RowHandle)("Broker5") = 0
+                            DT(iRow)("Broker2") = DT(iRow)("OrderQty")
+                            DT(iRow)("Broker3") = 0
+                            DT(iRow)("Broker4") = 0
+                            DT(iRow)("Broker5") = 0
                         Else
-                            DT(e.RowHandle)("Broker2") = 0
+                            DT(iRow)("Broker2") = 0
                             If CheckValidBroker(CmbFundCode.Text, 3) Then
-                                DT(e.RowHandle)("Broker3") = DT(e.RowHandle)("OrderQty")
-                                DT(e.RowHandle)("Broker4") = 0
-                                DT(e.RowHandle)("Broker5") = 0
+                                DT(iRow)("Broker3") = DT(iRow)("OrderQty")
+                                DT(iRow)("Broker4") = 0
+                                DT(iRow)("Broker5") = 0
                             Else
-                                DT(e.RowHandle)("Broker3") = 0
+                                DT(iRow)("Broker3") = 0
                                 If CheckValidBroker(CmbFundCode.Text, 4) Then
-                                    DT(e.RowHandle)("Broker4") = DT(e.RowHandle)("OrderQty")
-                                    DT(e.RowHandle)("Broker5") = 0
+                                    DT(iRow)("Broker4") = DT(iRow)("OrderQty")
+                                    DT(iRow)("Broker5") = 0
                                 Else
-                                    DT(e.RowHandle)("Broker4") = 0
+                                    DT(iRow)("Broker4") = 0
                                     If CheckValidBroker(CmbFundCode.Text, 5) Then
-                                        DT(e.RowHandle)("Broker5") = DT(e.RowHandle)("OrderQty")
+                                        DT(iRow)("Broker5") = DT(iRow)("OrderQty")
                                     Else
                                         Call MessageBox.Show(MainMdl.MYLanguage.Str_NoAvailableBroker, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                        DT(e.RowHandle)("OrderQty") = 0
-                                        DT(e.RowHandle)("TPercent") = DT(e.RowHandle)("CPercent")
+                                        DT(iRow)("OrderQty") = 0
+                                        DT(iRow)("TPercent") = DT(iRow)("CPercent")
                                     End If
                                 End If
                             End If
@@ -166,118 +169,118 @@ Partial Public Class UcRSOrderSingleFund
             If CheckValidBroker(CmbFundCode.Text, 2) Then
                 ' Broker1 is left out of the sum because it always takes the remainder. If brokers
                 ' 2 to 5 together exceed the quantity, only the edited broker is reset.
-                If (CInt(DT(e.RowHandle)("Broker2").ToString) + CInt(DT(e.RowHandle)("Broker3").ToString) + CInt(DT(e.RowHandle)("Broker4").ToString) + CInt(DT(e.RowHandle)("Broker5").ToString)) > CInt(DT(e.RowHandle)("OrderQty").ToString) Then
+                If (CInt(DT(iRow)("Broker2").ToString) + CInt(DT(iRow)("Broker3").ToString) + CInt(DT(iRow)("Broker4").ToString) + CInt(DT(iRow)("Broker5").ToString)) > CInt(DT(iRow)("OrderQty").ToString) Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_TotalUnitMoreThanQuantity, MainMdl.MYLanguage.Str_Overflow, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker2") = 0
+                    DT(iRow)("Broker2") = 0
                 End If
                 ' Broker1 takes whatever Broker2 does not. For example, quantity 1000 with Broker2
                 ' = 300 gives Broker1 = 700. Higher brokers are cleared, so splits must be entered
                 ' in ascending broker order.
-                DT(e.RowHandle)("Broker1") = CInt(DT(e.RowHandle)("OrderQty").ToString) - CInt(DT(e.RowHandle)("Broker2"))
-                DT(e.RowHandle)("Broker3") = 0
-                DT(e.RowHandle)("Broker4") = 0
-                DT(e.RowHandle)("Broker5") = 0
+                DT(iRow)("Broker1") = CInt(DT(iRow)("OrderQty").ToString) - CInt(DT(iRow)("Broker2"))
+                DT(iRow)("Broker3") = 0
+                DT(iRow)("Broker4") = 0
+                DT(iRow)("Broker5") = 0
             Else
                 ' For a broker that is not valid, a nonzero entry is rejected and zero is accepted
                 ' silently. Broker1 is not rebalanced in this case.
                 If Not e.Value = 0 Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_ThisIsNotValidBroker, MainMdl.MYLanguage.Str_InvalidBroker, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker2") = 0
+                    DT(iRow)("Broker2") = 0
                 End If
             End If
         End If
 
         If e.Column.FieldName = "Broker3" Then
             If CheckValidBroker(CmbFundCode.Text, 3) Then
-                If (CInt(DT(e.RowHandle)("Broker2").ToString) + CInt(DT(e.RowHandle)("Broker3").ToString) + CInt(DT(e.RowHandle)("Broker4").ToString) + CInt(DT(e.RowHandle)("Broker5").ToString)) > CInt(DT(e.RowHandle)("OrderQty").ToString) Then
+                If (CInt(DT(iRow)("Broker2").ToString) + CInt(DT(iRow)("Broker3").ToString) + CInt(DT(iRow)("Broker4").ToString) + CInt(DT(iRow)("Broker5").ToString)) > CInt(DT(iRow)("OrderQty").ToString) Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_TotalUnitMoreThanQuantity, MainMdl.MYLanguage.Str_Overflow, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker3") = 0
+                    DT(iRow)("Broker3") = 0
                 End If
                 ' Editing Broker3 keeps Broker2, clears 4 and 5, and gives Broker1 the remainder.
-                DT(e.RowHandle)("Broker1") = CInt(DT(e.RowHandle)("OrderQty").ToString) - CInt(DT(e.RowHandle)("Broker2").ToString) - CInt(DT(e.RowHandle)("Broker3"))
-                DT(e.RowHandle)("Broker4") = 0
-                DT(e.RowHandle)("Broker5") = 0
+                DT(iRow)("Broker1") = CInt(DT(iRow)("OrderQty").ToString) - CInt(DT(iRow)("Broker2").ToString) - CInt(DT(iRow)("Broker3"))
+                DT(iRow)("Broker4") = 0
+                DT(iRow)("Broker5") = 0
             Else
                 If Not e.Value = 0 Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_ThisIsNotValidBroker, MainMdl.MYLanguage.Str_InvalidBroker, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker3") = 0
+                    DT(iRow)("Broker3") = 0
                 End If
             End If
         End If
 
         If e.Column.FieldName = "Broker4" Then
             If CheckValidBroker(CmbFundCode.Text, 4) Then
-                If (CInt(DT(e.RowHandle)("Broker2").ToString) + CInt(DT(e.RowHandle)("Broker3").ToString) + CInt(DT(e.RowHandle)("Broker4").ToString) + CInt(DT(e.RowHandle)("Broker5").ToString)) > CInt(DT(e.RowHandle)("OrderQty").ToString) Then
+                If (CInt(DT(iRow)("Broker2").ToString) + CInt(DT(iRow)("Broker3").ToString) + CInt(DT(iRow)("Broker4").ToString) + CInt(DT(iRow)("Broker5").ToString)) > CInt(DT(iRow)("OrderQty").ToString) Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_TotalUnitMoreThanQuantity, MainMdl.MYLanguage.Str_Overflow, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker4") = 0
+                    DT(iRow)("Broker4") = 0
                 End If
                 ' Editing Broker4 keeps 2 and 3, clears 5, and gives Broker1 the remainder.
-                DT(e.RowHandle)("Broker1") = CInt(DT(e.RowHandle)("OrderQty").ToString) - CInt(DT(e.RowHandle)("Broker2").ToString) - CInt(DT(e.RowHandle)("Broker3").ToString) - CInt(DT(e.RowHandle)("Broker4"))
-                DT(e.RowHandle)("Broker5") = 0
+                DT(iRow)("Broker1") = CInt(DT(iRow)("OrderQty").ToString) - CInt(DT(iRow)("Broker2").ToString) - CInt(DT(iRow)("Broker3").ToString) - CInt(DT(iRow)("Broker4"))
+                DT(iRow)("Broker5") = 0
             Else
                 If Not e.Value = 0 Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_ThisIsNotValidBroker, MainMdl.MYLanguage.Str_InvalidBroker, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker4") = 0
+                    DT(iRow)("Broker4") = 0
                 End If
             End If
         End If
         If e.Column.FieldName = "Broker5" Then
             If CheckValidBroker(CmbFundCode.Text, 5) Then
-                If (CInt(DT(e.RowHandle)("Broker2").ToString) + CInt(DT(e.RowHandle)("Broker3").ToString) + CInt(DT(e.RowHandle)("Broker4").ToString) + CInt(DT(e.RowHandle)("Broker5").ToString)) > CInt(DT(e.RowHandle)("OrderQty").ToString) Then
+                If (CInt(DT(iRow)("Broker2").ToString) + CInt(DT(iRow)("Broker3").ToString) + CInt(DT(iRow)("Broker4").ToString) + CInt(DT(iRow)("Broker5").ToString)) > CInt(DT(iRow)("OrderQty").ToString) Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_TotalUnitMoreThanQuantity, MainMdl.MYLanguage.Str_Overflow, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker5") = 0
+                    DT(iRow)("Broker5") = 0
                 End If
-                DT(e.RowHandle)("Broker1") = CInt(DT(e.RowHandle)("OrderQty").ToString) - CInt(DT(e.RowHandle)("Broker2").ToString) - CInt(DT(e.RowHandle)("Broker3").ToString) - CInt(DT(e.RowHandle)("Broker4").ToString) - CInt(DT(e.RowHandle)("Broker5"))
+                DT(iRow)("Broker1") = CInt(DT(iRow)("OrderQty").ToString) - CInt(DT(iRow)("Broker2").ToString) - CInt(DT(iRow)("Broker3").ToString) - CInt(DT(iRow)("Broker4").ToString) - CInt(DT(iRow)("Broker5"))
             Else
                 If Not e.Value = 0 Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_ThisIsNotValidBroker, MainMdl.MYLanguage.Str_InvalidBroker, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("Broker5") = 0
+                    DT(iRow)("Broker5") = 0
                 End If
             End If
         End If
 
         If e.Column.FieldName = "TPercent" Then
-            If DT(e.RowHandle)("Veto").ToString <> "True" Then
+            If DT(iRow)("Veto").ToString <> "True" Then
                 Call MessageBox.Show(MainMdl.MYLanguage.Str_VetoDetected, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                DT(e.RowHandle)("TPercent") = DT(e.RowHandle)("CPercent")
-                DT(e.RowHandle)("OrderQty") = 0
-                DT(e.RowHandle)("Broker1") = 0
-                DT(e.RowHandle)("Broker2") = 0
-                DT(e.RowHandle)("Broker3") = 0
-                DT(e.RowHandle)("Broker4") = 0
-                DT(e.RowHandle)("Broker5") = 0
+                DT(iRow)("TPercent") = DT(iRow)("CPercent")
+                DT(iRow)("OrderQty") = 0
+                DT(iRow)("Broker1") = 0
+                DT(iRow)("Broker2") = 0
+                DT(iRow)("Broker3") = 0
+                DT(iRow)("Broker4") = 0
+                DT(iRow)("Broker5") = 0
 
 
             ElseIf e.Value < 0 Or e.Value > 100 Then
                 ' An out-of-range target clears the row and sets the target to 0, not back to the
                 ' current percent.
                 Call MessageBox.Show(MainMdl.MYLanguage.Str_PercentageMustBe0To100, MainMdl.MYLanguage.Str_Overflow, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                DT(e.RowHandle)("TPercent") = 0
-                DT(e.RowHandle)("OrderQty") = 0
-                DT(e.RowHandle)("Broker1") = 0
-                DT(e.RowHandle)("Broker2") = 0
-                DT(e.RowHandle)("Broker3") = 0
-                DT(e.RowHandle)("Broker4") = 0
-                DT(e.RowHandle)("Broker5") = 0
+                DT(iRow)("TPercent") = 0
+                DT(iRow)("OrderQty") = 0
+                DT(iRow)("Broker1") = 0
+                DT(iRow)("Broker2") = 0
+                DT(iRow)("Broker3") = 0
+                DT(iRow)("Broker4") = 0
+                DT(iRow)("Broker5") = 0
 
-            ElseIf DT(e.RowHandle)("BuySell").ToString = "BUY" Then
+            ElseIf DT(iRow)("BuySell").ToString = "BUY" Then
                 ' On a buy the target may not fall below the current percent.
-                If DT(e.RowHandle)("TPercent") < DT(e.RowHandle)("CPercent") Then
+                If DT(iRow)("TPercent") < DT(iRow)("CPercent") Then
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_CannotLessThanCurrentPerc, MainMdl.MYLanguage.Str_InvalidTargetPerc, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    DT(e.RowHandle)("TPercent") = DT(e.RowHandle)("CPercent")
-                    DT(e.RowHandle)("OrderQty") = 0
-                    DT(e.RowHandle)("Broker1") = 0
-                    DT(e.RowHandle)("Broker2") = 0
-                    DT(e.RowHandle)("Broker3") = 0
-                    DT(e.RowHandle)("Broker4") = 0
-                    DT(e.RowHandle)("Broker5") = 0
-                ElseIf CDbl(DT(e.RowHandle)("TPercent")) = 0 Then
-                    DT(e.RowHandle)("OrderQty") = 0
-                    DT(e.RowHandle)("Broker1") = 0
-                    DT(e.RowHandle)("Broker2") = 0
-                    DT(e.RowHandle)("Broker3") = 0
-                    DT(e.RowHandle)("Broker4") = 0
-                    DT(e.RowHandle)("Broker5") = 0
+                    DT(iRow)("TPercent") = DT(iRow)("CPercent")
+                    DT(iRow)("OrderQty") = 0
+                    DT(iRow)("Broker1") = 0
+                    DT(iRow)("Broker2") = 0
+                    DT(iRow)("Broker3") = 0
+                    DT(iRow)("Broker4") = 0
+                    DT(iRow)("Broker5") = 0
+                ElseIf CDbl(DT(iRow)("TPercent")) = 0 Then
+                    DT(iRow)("OrderQty") = 0
+                    DT(iRow)("Broker1") = 0
+                    DT(iRow)("Broker2") = 0
+                    DT(iRow)("Broker3") = 0
+                    DT(iRow)("Broker4") = 0
+                    DT(iRow)("Broker5") = 0
                 Else
                     'Round quantity
                     If m_iRoundOpt = 1 Then
@@ -287,59 +290,59 @@ Partial Public Class UcRSOrderSingleFund
                         ' 50 and ERate 2 give 20,000 / 25 = 800 units. That is 800 with option 1
                         ' and 0 with option 2. Abs keeps the quantity positive when the target is
                         ' below the current percent.
-                        DT(e.RowHandle)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(e.RowHandle)("TPercent")) - CDbl(DT(e.RowHandle)("CPercent"))) / 100 / (CDbl(DT(e.RowHandle)("Price")) / CDbl(DT(e.RowHandle)("ERate"))), 0, MidpointRounding.AwayFromZero) / 100) * 100)
+                        DT(iRow)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(iRow)("TPercent")) - CDbl(DT(iRow)("CPercent"))) / 100 / (CDbl(DT(iRow)("Price")) / CDbl(DT(iRow)("ERate"))), 0, MidpointRounding.AwayFromZero) / 100) * 100)
                     ElseIf m_iRoundOpt = 2 Then
-                        DT(e.RowHandle)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(e.RowHandle)("TPercent")) - CDbl(DT(e.RowHandle)("CPercent"))) / 100 / (CDbl(DT(e.RowHandle)("Price")) / CDbl(DT(e.RowHandle)("ERate"))), 0, MidpointRounding.AwayFromZero) / 1000) * 1000)
+                        DT(iRow)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(iRow)("TPercent")) - CDbl(DT(iRow)("CPercent"))) / 100 / (CDbl(DT(iRow)("Price")) / CDbl(DT(iRow)("ERate"))), 0, MidpointRounding.AwayFromZero) / 1000) * 1000)
                     Else
-                        DT(e.RowHandle)("OrderQty") = Math.Abs(Math.Round(TxtFundValue.Text * (CDbl(DT(e.RowHandle)("TPercent")) - CDbl(DT(e.RowHandle)("CPercent"))) / 100 / (CDbl(DT(e.RowHandle)("Price")) / CDbl(DT(e.RowHandle)("ERate"))), 0, MidpointRounding.AwayFromZero))
+                        DT(iRow)("OrderQty") = Math.Abs(Math.Round(TxtFundValue.Text * (CDbl(DT(iRow)("TPercent")) - CDbl(DT(iRow)("CPercent"))) / 100 / (CDbl(DT(iRow)("Price")) / CDbl(DT(iRow)("ERate"))), 0, MidpointRounding.AwayFromZero))
                     End If
                     ' The whole quantity is put on Broker1 here, and CheckValidBroker is not
                     ' consulted.
-                    DT(e.RowHandle)("Broker1") = DT(e.RowHandle)("OrderQty")
-                    DT(e.RowHandle)("Broker2") = 0
-                    DT(e.RowHandle)("Broker3") = 0
-                    DT(e.RowHandle)("Broker4") = 0
-                    DT(e.RowHandle)("Broker5") = 0
+                    DT(iRow)("Broker1") = DT(iRow)("OrderQty")
+                    DT(iRow)("Broker2") = 0
+                    DT(iRow)("Broker3") = 0
+                    DT(iRow)("Broker4") = 0
+                    DT(iRow)("Broker5") = 0
                 End If
 
-            ElseIf DT(e.RowHandle)("TPercent") > DT(e.RowHandle)("CPercent") Then
+            ElseIf DT(iRow)("TPercent") > DT(iRow)("CPercent") Then
                 ' On a sell the target may not rise above the current percent. The side cell is
                 ' reset along with the rest of the row.
                 Call MessageBox.Show(MainMdl.MYLanguage.Str_CannotMoreThanCurrentPerc, MainMdl.MYLanguage.Str_InvalidTargetPerc, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                DT(e.RowHandle)("TPercent") = DT(e.RowHandle)("CPercent")
-                DT(e.RowHandle)("OrderQty") = 0
-                DT(e.RowHandle)("BuySell") = 0
-                DT(e.RowHandle)("Broker1") = 0
-                DT(e.RowHandle)("Broker2") = 0
-                DT(e.RowHandle)("Broker3") = 0
-                DT(e.RowHandle)("Broker4") = 0
-                DT(e.RowHandle)("Broker5") = 0
+                DT(iRow)("TPercent") = DT(iRow)("CPercent")
+                DT(iRow)("OrderQty") = 0
+                DT(iRow)("BuySell") = 0
+                DT(iRow)("Broker1") = 0
+                DT(iRow)("Broker2") = 0
+                DT(iRow)("Broker3") = 0
+                DT(iRow)("Broker4") = 0
+                DT(iRow)("Broker5") = 0
 
             Else
 
                 If CDbl(e.Value) = 0 Then
                     ' A sell target of zero means selling the entire holding. The quantity equals
                     ' the holding exactly, with no lot rounding.
-                    DT(e.RowHandle)("OrderQty") = DT(e.RowHandle)("CurrentHolding")
-                    DT(e.RowHandle)("Broker1") = DT(e.RowHandle)("OrderQty")
-                    DT(e.RowHandle)("Broker2") = 0
-                    DT(e.RowHandle)("Broker3") = 0
-                    DT(e.RowHandle)("Broker4") = 0
-                    DT(e.RowHandle)("Broker5") = 0
+                    DT(iRow)("OrderQty") = DT(iRow)("CurrentHolding")
+                    DT(iRow)("Broker1") = DT(iRow)("OrderQty")
+                    DT(iRow)("Broker2") = 0
+                    DT(iRow)("Broker3") = 0
+                    DT(iRow)("Broker4") = 0
+                    DT(iRow)("Broker5") = 0
                 Else
                     'Round quantity
                     If m_iRoundOpt = 1 Then
-                        DT(e.RowHandle)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(e.RowHandle)("TPercent")) - CDbl(DT(e.RowHandle)("CPercent"))) / 100 / (CDbl(DT(e.RowHandle)("Price")) / CDbl(DT(e.RowHandle)("ERate"))), 0, MidpointRounding.AwayFromZero) / 100) * 100)
+                        DT(iRow)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(iRow)("TPercent")) - CDbl(DT(iRow)("CPercent"))) / 100 / (CDbl(DT(iRow)("Price")) / CDbl(DT(iRow)("ERate"))), 0, MidpointRounding.AwayFromZero) / 100) * 100)
                     ElseIf m_iRoundOpt = 2 Then
-                        DT(e.RowHandle)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(e.RowHandle)("TPercent")) - CDbl(DT(e.RowHandle)("CPercent"))) / 100 / (CDbl(DT(e.RowHandle)("Price")) / CDbl(DT(e.RowHandle)("ERate"))), 0, MidpointRounding.AwayFromZero) / 1000) * 1000)
+                        DT(iRow)("OrderQty") = Math.Abs(Math.Truncate(Math.Round(TxtFundValue.Text * (CDbl(DT(iRow)("TPercent")) - CDbl(DT(iRow)("CPercent"))) / 100 / (CDbl(DT(iRow)("Price")) / CDbl(DT(iRow)("ERate"))), 0, MidpointRounding.AwayFromZero) / 1000) * 1000)
                     Else
-                        DT(e.RowHandle)("OrderQty") = Math.Abs(Math.Round(TxtFundValue.Text * (CDbl(DT(e.RowHandle)("TPercent")) - CDbl(DT(e.RowHandle)("CPercent"))) / 100 / (CDbl(DT(e.RowHandle)("Price")) / CDbl(DT(e.RowHandle)("ERate"))), 0, MidpointRounding.AwayFromZero))
+                        DT(iRow)("OrderQty") = Math.Abs(Math.Round(TxtFundValue.Text * (CDbl(DT(iRow)("TPercent")) - CDbl(DT(iRow)("CPercent"))) / 100 / (CDbl(DT(iRow)("Price")) / CDbl(DT(iRow)("ERate"))), 0, MidpointRounding.AwayFromZero))
                     End If
-                    DT(e.RowHandle)("Broker1") = DT(e.RowHandle)("OrderQty")
-                    DT(e.RowHandle)("Broker2") = 0
-                    DT(e.RowHandle)("Broker3") = 0
-                    DT(e.RowHandle)("Broker4") = 0
-                    DT(e.RowHandle)("Broker5") = 0
+                    DT(iRow)("Broker1") = DT(iRow)("OrderQty")
+                    DT(iRow)("Broker2") = 0
+                    DT(iRow)("Broker3") = 0
+                    DT(iRow)("Broker4") = 0
+                    DT(iRow)("Broker5") = 0
                 End If
 
             End If
@@ -348,13 +351,13 @@ Partial Public Class UcRSOrderSingleFund
         ' Market value in security currency = (holding + quantity for BUY, − quantity for SELL,
         ' nothing otherwise) × price. The fund-currency value divides that by ERate. For example,
         ' holding 5000, a sell of 1000, price 50 and ERate 2 give 200,000 and 100,000.
-        gCurrentHolding = DT(e.RowHandle)("CurrentHolding")
-        gOrderQty = DT(e.RowHandle)("OrderQty")
-        iPrice = DT(e.RowHandle)("Price")
-        dERate = DT(e.RowHandle)("ERate")
+        gCurrentHolding = DT(iRow)("CurrentHolding")
+        gOrderQty = DT(iRow)("OrderQty")
+        iPrice = DT(iRow)("Price")
+        dERate = DT(iRow)("ERate")
         mktvalue = (gCurrentHolding + IIf(strBuySell = "BUY", gOrderQty, IIf(strBuySell = "SELL", gOrderQty * -1, 0))) * iPrice
-        DT(e.RowHandle)("MarketValueSC") = mktvalue
-        DT(e.RowHandle)("MarketValueFC") = mktvalue / dERate
+        DT(iRow)("MarketValueSC") = mktvalue
+        DT(iRow)("MarketValueFC") = mktvalue / dERate
 
 
 

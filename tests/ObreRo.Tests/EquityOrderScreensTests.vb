@@ -434,4 +434,54 @@ Public Class EquityOrderScreensTests
         Assert.Equal("FUND03", shownFund)
     End Sub
 
+    ' Loads the fund on the single fund screen, as the user choosing it and leaving the field.
+    Private Shared Sub LoadSingleFund(ByVal screen As ObreRo.UcRSOrderSingleFund, ByVal fundCode As String)
+        Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbFundCode")
+        fund.SetMyValue(fundCode)
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fund, {EventArgs.Empty})
+    End Sub
+
+    ' EQUITY > Single Fund: with the grid sorted by stock, descending, a quantity typed on IHH's row
+    ' is routed to that row's broker, not to the row at the same place in the table.
+    <Fact>
+    Public Sub SingleFundOrderQuantityTypedInASortedGridGoesToThatStocksRow()
+        SignIn()
+        Dim UCOrderSingleFund As New ObreRo.UcRSOrderSingleFund
+        Dim edited As DataRow = Nothing, others As DataRow() = Nothing
+        OpenTab(UCOrderSingleFund, "Order Single Fund", Sub()
+                                                            LoadSingleFund(UCOrderSingleFund, "FUND03")
+                                                            Dim grid As GridView = View(UCOrderSingleFund, "GridOrder")
+                                                            grid.Columns("qStockCode").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                                            Dim listed As DataTable = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                            edited = listed.Select("qStockCode = '5225'").Single()
+                                                            Assert.NotEqual(listed.Rows.IndexOf(edited), grid.GetRowHandle(listed.Rows.IndexOf(edited)))
+                                                            grid.SetRowCellValue(grid.GetRowHandle(listed.Rows.IndexOf(edited)), "OrderQty", 1000)
+                                                            others = listed.Rows.Cast(Of DataRow).Where(Function(r) r IsNot edited).ToArray()
+                                                        End Sub)
+        Assert.Equal(1000.0, CDbl(edited("Broker1")))
+        Assert.All(others, Sub(r) Assert.Equal(0.0, Val(r("Broker1").ToString)))
+    End Sub
+
+    ' EQUITY > Order Amendment: with the funds sorted descending, a quantity typed on FUND01's row is
+    ' FUND01's; FUND02 keeps its own.
+    <Fact>
+    Public Sub OrderAmendmentQuantityTypedInASortedGridGoesToThatFundsRow()
+        SignIn()
+        Dim UCRSOrderAmendment As New ObreRo.UcRSOrderAmendment
+        Dim listed As DataTable = Nothing, fund02 As Double
+        OpenTab(UCRSOrderAmendment, "Order Amendment", Sub()
+                                                           WhenShown(Of ObreRo.FormRadarStockOrderList)(Sub(list) DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList")))
+                                                           Find(Of LookUpEdit)(UCRSOrderAmendment, "CmbStock").EditValue = "5225"
+                                                           Dim grid As GridView = View(UCRSOrderAmendment, "GridOrderAmend")
+                                                           grid.Columns("qFundCode").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                                           listed = CType(Find(Of GridControl)(UCRSOrderAmendment, "GridOrderAmend").DataSource, DataTable)
+                                                           Dim fund01 As Integer = listed.Rows.IndexOf(listed.Select("qFundCode = 'FUND01'").Single())
+                                                           Assert.NotEqual(fund01, grid.GetRowHandle(fund01))
+                                                           fund02 = CDbl(listed.Select("qFundCode = 'FUND02'").Single()("Quantity"))
+                                                           grid.SetRowCellValue(grid.GetRowHandle(fund01), "Quantity", 3500)
+                                                       End Sub)
+        Assert.Equal(3500.0, CDbl(listed.Select("qFundCode = 'FUND01'").Single()("Quantity")))
+        Assert.Equal(fund02, CDbl(listed.Select("qFundCode = 'FUND02'").Single()("Quantity")))
+    End Sub
+
 End Class
