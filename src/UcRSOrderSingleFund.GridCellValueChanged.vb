@@ -62,6 +62,11 @@ Partial Public Class UcRSOrderSingleFund
                 Call MessageBox.Show(MainMdl.MYLanguage.Str_VetoDetected, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 DT(iRow)("OrderQty") = 0
                 DT(iRow)("TPercent") = DT(iRow)("CPercent")
+                DT(iRow)("Broker1") = 0
+                DT(iRow)("Broker2") = 0
+                DT(iRow)("Broker3") = 0
+                DT(iRow)("Broker4") = 0
+                DT(iRow)("Broker5") = 0
 
             Else 'Not Veto
                 'Check sell quantity more than current holding
@@ -71,6 +76,11 @@ Partial Public Class UcRSOrderSingleFund
                     Call MessageBox.Show(MainMdl.MYLanguage.Str_QuantityMoreThanHolding, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     DT(iRow)("OrderQty") = 0
                     DT(iRow)("TPercent") = DT(iRow)("CPercent")
+                    DT(iRow)("Broker1") = 0
+                    DT(iRow)("Broker2") = 0
+                    DT(iRow)("Broker3") = 0
+                    DT(iRow)("Broker4") = 0
+                    DT(iRow)("Broker5") = 0
                 Else
 
                     ' Lots are truncated toward zero and never rounded up. With option 1, 1250

@@ -462,6 +462,31 @@ Public Class EquityOrderScreensTests
         Assert.All(others, Sub(r) Assert.Equal(0.0, Val(r("Broker1").ToString)))
     End Sub
 
+    ' EQUITY > Single Fund: a sell of 1,000 IHH routed to the first broker, then raised above the
+    ' holding of 2,000, is refused: the quantity and its broker allocation both go back to 0.
+    <Fact>
+    Public Sub SingleFundSellAboveTheHoldingClearsTheBrokerAllocationWithTheQuantity()
+        SignIn()
+        Dim UCOrderSingleFund As New ObreRo.UcRSOrderSingleFund
+        Dim ihh As DataRow = Nothing, refused As List(Of String) = Nothing
+        OpenTab(UCOrderSingleFund, "Order Single Fund", Sub()
+                                                            LoadSingleFund(UCOrderSingleFund, "FUND03")
+                                                            Dim grid As GridView = View(UCOrderSingleFund, "GridOrder")
+                                                            Dim listed As DataTable = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                            Dim handle As Integer = grid.GetRowHandle(listed.Rows.IndexOf(listed.Select("qStockCode = '5225'").Single()))
+                                                            grid.SetRowCellValue(handle, "BuySell", "SELL")
+                                                            grid.SetRowCellValue(handle, "OrderQty", 1000)
+                                                            Messages.Clear()
+                                                            grid.SetRowCellValue(handle, "OrderQty", 3000)
+                                                            refused = Messages.ToList()
+                                                            listed = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                            ihh = listed.Select("qStockCode = '5225'").Single()
+                                                        End Sub)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_QuantityMoreThanHolding}, refused.ToArray())
+        Assert.Equal(0.0, CDbl(ihh("OrderQty")))
+        Assert.Equal(0.0, CDbl(ihh("Broker1")))
+    End Sub
+
     ' EQUITY > Order Amendment: with the funds sorted descending, a quantity typed on FUND01's row is
     ' FUND01's; FUND02 keeps its own.
     <Fact>
