@@ -306,8 +306,8 @@ Partial Public Class UcRSOrderSingleFund
                     Else
                         DT(iRow)("OrderQty") = Math.Abs(Math.Round(TxtFundValue.Text * (CDbl(DT(iRow)("TPercent")) - CDbl(DT(iRow)("CPercent"))) / 100 / (CDbl(DT(iRow)("Price")) / CDbl(DT(iRow)("ERate"))), 0, MidpointRounding.AwayFromZero))
                     End If
-                    ' The whole quantity is put on Broker1 here, and CheckValidBroker is not
-                    ' consulted.
+                    ' The whole quantity is put on Broker1 here; below it moves to the first
+                    ' valid broker when Broker1 is not valid for the fund.
                     DT(iRow)("Broker1") = DT(iRow)("OrderQty")
                     DT(iRow)("Broker2") = 0
                     DT(iRow)("Broker3") = 0
@@ -355,6 +355,22 @@ Partial Public Class UcRSOrderSingleFund
                     DT(iRow)("Broker5") = 0
                 End If
 
+            End If
+
+            ' As on a quantity edit, the whole quantity goes to the first valid broker in the order
+            ' 1 to 5, and with none valid the order is cancelled.
+            If CDbl(DT(iRow)("Broker1")) > 0 And Not CheckValidBroker(CmbFundCode.Text, 1) Then
+                DT(iRow)("Broker1") = 0
+                For iBroker As Integer = 2 To 5
+                    If CheckValidBroker(CmbFundCode.Text, iBroker) Then
+                        DT(iRow)("Broker" & iBroker) = DT(iRow)("OrderQty")
+                        Exit For
+                    ElseIf iBroker = 5 Then
+                        Call MessageBox.Show(MainMdl.MYLanguage.Str_NoAvailableBroker, MainMdl.MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        DT(iRow)("OrderQty") = 0
+                        DT(iRow)("TPercent") = DT(iRow)("CPercent")
+                    End If
+                Next
             End If
         End If
 

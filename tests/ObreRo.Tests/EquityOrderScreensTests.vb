@@ -487,6 +487,36 @@ Public Class EquityOrderScreensTests
         Assert.Equal(0.0, CDbl(ihh("Broker1")))
     End Sub
 
+    ' EQUITY > Single Fund: when the user's first favourite broker is not one that deals, a buy
+    ' worked out from a target percent goes to the first valid broker, as a typed quantity does.
+    <Fact>
+    Public Sub SingleFundTargetPercentOrderGoesToTheFirstValidBroker()
+        SignIn()
+        Dim favourite As DataRow = AppServer.Store.Table("_FoEqtFavBrokerPdf").Select("U_ID = 'admin'").Single()
+        Dim firstBroker As Object = favourite("Broker1")
+        Dim ihh As DataRow = Nothing
+        favourite("Broker1") = ""
+        Try
+            Dim UCOrderSingleFund As New ObreRo.UcRSOrderSingleFund
+            OpenTab(UCOrderSingleFund, "Order Single Fund", Sub()
+                                                                LoadSingleFund(UCOrderSingleFund, "FUND03")
+                                                                Dim grid As GridView = View(UCOrderSingleFund, "GridOrder")
+                                                                Dim listed As DataTable = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                                Dim handle As Integer = grid.GetRowHandle(listed.Rows.IndexOf(listed.Select("qStockCode = '5225'").Single()))
+                                                                grid.SetRowCellValue(handle, "BuySell", "BUY")
+                                                                listed = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                                grid.SetRowCellValue(handle, "TPercent", CDbl(listed.Select("qStockCode = '5225'").Single()("CPercent")) + 1)
+                                                                listed = CType(Find(Of GridControl)(UCOrderSingleFund, "GridOrder").DataSource, DataTable)
+                                                                ihh = listed.Select("qStockCode = '5225'").Single()
+                                                            End Sub)
+        Finally
+            favourite("Broker1") = firstBroker
+        End Try
+        Assert.True(CDbl(ihh("OrderQty")) > 0)
+        Assert.Equal(0.0, CDbl(ihh("Broker1")))
+        Assert.Equal(CDbl(ihh("OrderQty")), CDbl(ihh("Broker2")) + CDbl(ihh("Broker3")) + CDbl(ihh("Broker4")) + CDbl(ihh("Broker5")))
+    End Sub
+
     ' EQUITY > Order Amendment: with the funds sorted descending, a quantity typed on FUND01's row is
     ' FUND01's; FUND02 keeps its own.
     <Fact>
