@@ -107,9 +107,9 @@ Partial Public Class UcRSOrderAmendment
                 Dim dNPTAmt As Double = 0
 
                 ' The purchase level is rebuilt as the service level, less this ticket's stored
-                ' total, plus the grid total, which is negative for SELL. For example, 50000 -
-                ' 10000 + 12000 gives 52000 for a buy, or 28000 for a sell.
-                dCPL = RadarStockService.GetCurrentPurchaseLevel(dtBoBizDate) - dTotalAmount  ' minus off the current ticket total amount
+                ' total, plus the grid total, both negative for SELL. For example, 50000 -
+                ' 10000 + 12000 gives 52000 for a buy, or 50000 + 10000 - 12000 = 48000 for a sell.
+                dCPL = RadarStockService.GetCurrentPurchaseLevel(dtBoBizDate) - IIf(m_sBuySell.ToUpper = "SELL", dTotalAmount * -1, dTotalAmount)  ' minus off the current ticket total amount
                 dCPL = dCPL + IIf(m_sBuySell.ToUpper = "SELL", CalGridTotalTradeValue() * -1, CalGridTotalTradeValue())
                 dNPTAmt = RadarStockService.GetCurrentThresholdTierAmt()
 

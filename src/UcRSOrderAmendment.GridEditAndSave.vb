@@ -178,10 +178,11 @@ Partial Public Class UcRSOrderAmendment
                         dtThresholdTier = FendarenServices.SDFComplianceService.GetaaAAAThresholdTierSdfByActiveNoTrigger
                         If dtThresholdTier.Rows.Count > 0 Then
                             RefreshDailyThreshold() 'Refresh Daily Amount
-                            ' The purchase level is what is already recorded for the trade date
-                            ' plus this grid's trade value. Going over the tier amount needs
-                            ' confirmation, and confirming sends an email alert after the save.
-                            Dim dPurchaseLevel = FendarenServices.RadarStockService.GetCurrentPurchaseLevel(DtTradeDate.DateTime) + CalGridTotalTradeValue()
+                            ' The purchase level is what is already recorded for the trade date,
+                            ' less this ticket's stored total, plus this grid's trade value, both
+                            ' negative for SELL. Going over the tier amount needs confirmation, and
+                            ' confirming sends an email alert after the save.
+                            Dim dPurchaseLevel = FendarenServices.RadarStockService.GetCurrentPurchaseLevel(DtTradeDate.DateTime) - IIf(m_sBuySell.ToUpper = "SELL", dTotalAmount * -1, dTotalAmount) + IIf(m_sBuySell.ToUpper = "SELL", CalGridTotalTradeValue() * -1, CalGridTotalTradeValue())
                             dDailyThresholdAmt = FendarenServices.RadarStockService.GetCurrentThresholdTierAmt()
                             If dPurchaseLevel > dDailyThresholdAmt Then
                                 If MessageBox.Show(MYLanguage.Str_PurchaseLevelBreached, _

@@ -539,4 +539,50 @@ Public Class EquityOrderScreensTests
         Assert.Equal(fund02, CDbl(listed.Select("qFundCode = 'FUND02'").Single()("Quantity")))
     End Sub
 
+    ' EQUITY > Order Amendment with the daily threshold shown per order: a sell order group of the
+    ' business date, loaded unchanged, leaves the day's purchase level as the server gives it (its
+    ' stored sale is taken out, and the grid's sale put back), and saving it breaches no threshold
+    ' tier 20,000 above that level.
+    <Fact>
+    Public Sub OrderAmendmentOfAnUnchangedSellShowsTheDaysPurchaseLevel()
+        SignIn()
+        Dim bizDate As Date = FendarenServiceRef.FendarenServices.UtilityService.GetBoBizDate(0, 0)
+        Dim settings As DataRow() = AppServer.Store.Table("_Setting").Select("S_Name IN ('DailyThresHold', 'DailyThresholdAlertLevel')", "S_Name")
+        Dim oldSettings As Object() = settings.Select(Function(r) r("S_Value")).ToArray()
+        Dim orders As DataRow() = AppServer.Store.Table("FoEqtPositionTrn").Select("OrderGrpID = 'GRPE0005225A'")
+        Dim oldOrders As Object()() = orders.Select(Function(r) New Object() {r("qTrnCode"), r("TradeDate")}).ToArray()
+        Dim tier As DataRow = AppServer.Store.Table("aaAAAThresholdTierSdf").Select("qTierID = 'T1'").Single()
+        Dim oldTier As Object = tier("Amount")
+        Dim shown As String = Nothing, level As Double, saved As List(Of String) = Nothing
+        settings(0)("S_Value") = "True"
+        settings(1)("S_Value") = "ORDER"
+        For Each r As DataRow In orders
+            r("qTrnCode") = "SS"
+            r("TradeDate") = bizDate
+        Next
+        Try
+            level = FendarenServiceRef.FendarenServices.RadarStockService.GetCurrentPurchaseLevel(bizDate)
+            tier("Amount") = level + 20000
+            Dim UCRSOrderAmendment As New ObreRo.UcRSOrderAmendment
+            OpenTab(UCRSOrderAmendment, "Order Amendment", Sub()
+                                                               WhenShown(Of ObreRo.FormRadarStockOrderList)(Sub(list) DoubleClickGrid(Find(Of GridControl)(list, "GridOrderList")))
+                                                               Find(Of LookUpEdit)(UCRSOrderAmendment, "CmbStock").EditValue = "5225"
+                                                               shown = Find(Of LabelControl)(UCRSOrderAmendment, "LblCPLAmt").Text
+                                                               Messages.Clear()
+                                                               Press(UCRSOrderAmendment, "BtnSave")
+                                                               saved = Messages.ToList()
+                                                           End Sub)
+        Finally
+            tier("Amount") = oldTier
+            settings(0)("S_Value") = oldSettings(0)
+            settings(1)("S_Value") = oldSettings(1)
+            For i As Integer = 0 To orders.Length - 1
+                orders(i)("qTrnCode") = oldOrders(i)(0)
+                orders(i)("TradeDate") = oldOrders(i)(1)
+            Next
+        End Try
+        Assert.Equal("RM " & FormatNumber(level, 2, TriState.False, TriState.UseDefault, TriState.True), shown)
+        Assert.Equal({FendarenMultilingual.Class_EN_US.Str_SuccessfullySaved_Order}, saved.ToArray())
+    End Sub
+
 End Class
