@@ -39,7 +39,8 @@ Public Class UcUTOrder
                      "NetProceed,Decimal,0|" & _
                      "ExchgRateSF,double,0|" & _
                      "qUTFTrnID|" & _
-                     "TotalHolding,Decimal,0"
+                     "TotalHolding,Decimal,0|" & _
+                     "qStockCode|qCPCode|qTrnCode|TradeDate,Date|ValueDate,Date|TranPrice,Decimal,0|Remarks"
         ' sCol and objValidate must be assigned before this line. The index change fires
         ' CmbTranMode_SelectedIndexChanged, which calls Initialise while bNew is still True.
         CmbTranMode.SelectedIndex = 0
@@ -465,6 +466,15 @@ Public Class UcUTOrder
                         MessageBox.Show(MYLanguage.Str_MissingFundCode, MYLanguage.Str_UnableSave, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
                     End If
+                    ' Each row carries the order's stock, counterparty, buy/sell code, dates, price
+                    ' and remarks.
+                    DTUTFOrder(i)("qStockCode") = cmbStockCode.EditValue
+                    DTUTFOrder(i)("qCPCode") = cmbCPCode.EditValue
+                    DTUTFOrder(i)("qTrnCode") = sTrnCode
+                    DTUTFOrder(i)("TradeDate") = dtpOrderDate.EditValue
+                    DTUTFOrder(i)("ValueDate") = dtpValDate.EditValue
+                    DTUTFOrder(i)("TranPrice") = CDec(txtPrice.Text)
+                    DTUTFOrder(i)("Remarks") = mmRemarks.Text
                 Next
 
                 ' The order ID label is empty for a new order and holds the ID for a loaded one.

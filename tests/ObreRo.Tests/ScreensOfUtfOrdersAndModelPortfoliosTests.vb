@@ -931,6 +931,37 @@ Public Class ScreensOfUtfOrdersAndModelPortfoliosTests
         Assert.Equal({"FUND01 1000"}, loaded.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("qFundCode")) & " " & CDec(r("OrderUnit")).ToString("0")).ToArray())
     End Sub
 
+    ' UTF Order, Save: a new buy order keeps what the screen gathered for it, its stock, counterparty, buy code,
+    ' dates, price and remarks, on its fund's row.
+    <Fact>
+    Public Sub UtfOrderSavesTheStockCounterpartyCodeDatesAndPriceOfANewOrder()
+        SignIn()
+        Dim remarks As String = "UTF order " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim uc As New ObreRo.UcUTOrder
+        Dim saved As String() = Nothing
+        Try
+            OpenTab(uc, "UTF Order",
+                    Sub()
+                        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbStockCode").SetMyValue("UTF001")
+                        Find(Of FendarenControls.FendarenLookUpEdit)(uc, "cmbCPCode").SetMyValue("FHL01")
+                        Find(Of DateEdit)(uc, "dtpOrderDate").EditValue = #6/12/2031#
+                        Find(Of DateEdit)(uc, "dtpValDate").EditValue = #6/13/2031#
+                        Find(Of TextEdit)(uc, "txtPrice").Text = "1.5"
+                        Find(Of MemoEdit)(uc, "mmRemarks").Text = remarks
+                        Dim view = ViewOf(uc, "gcUTFOrder")
+                        view.SetRowCellValue(0, "qFundCode", "FUND01")
+                        view.SetRowCellValue(0, "OrderUnit", 1000D)
+                        Press(uc, "btnSave")
+                    End Sub)
+            saved = AppServer.Store.Table("FoUTFPositionTrn").Select("Remarks = '" & remarks & "'").Select(
+                Function(r) String.Join(" ", r("qFundCode"), r("qStockCode"), r("qCPCode"), r("qTrnCode"), CDate(r("TradeDate")).ToString("yyyy-MM-dd"),
+                                        CDate(r("ValueDate")).ToString("yyyy-MM-dd"), CDec(r("TranPrice")).ToString("0.##"), CDec(r("OrderUnit")).ToString("0"))).ToArray()
+        Finally
+            AppServer.Store.Delete("FoUTFPositionTrn", "Remarks", remarks)
+        End Try
+        Assert.Equal({"FUND01 UTF001 FHL01 UP 2031-06-12 2031-06-13 1.5 1000"}, saved)
+    End Sub
+
     ''' <summary>Runs the step with the end of day integration marked completed (the company setting the
     ''' UTF order screens check), then marks it as before.</summary>
     Private Shared Sub WithEndOfDayCompleted(ByVal stepToRun As Action)
