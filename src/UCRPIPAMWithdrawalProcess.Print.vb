@@ -156,7 +156,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                                     sumWrapFeeTax = CDbl(sumWrapFeeTax + dr("WrapFeeTax"))
 
                                     '60000.00-5588.90-4.80-264.00-7058.75-13.00-131.00=43929.55
-                                    dr("AmountAfterFees") = vhistory(i).GrossProceed - vhistory(i).ExpMngFee - vhistory(i).ExpCustFee - vhistory(i).ExpPerformanceFee - vhistory(i).MngFeeTax - vhistory(i).CustFeeTax - vhistory(i).PerfFeeTax - vhistory(i).WrapFeeTax
+                                    dr("AmountAfterFees") = vhistory(i).GrossProceed - vhistory(i).ExpMngFee - vhistory(i).ExpCustFee - vhistory(i).ExpPerformanceFee - vhistory(i).MngFeeTax - vhistory(i).CustFeeTax - vhistory(i).PerfFeeTax - vhistory(i).ExpMaintenanceFee - vhistory(i).ExpWrapFee - vhistory(i).WrapFeeTax
                                     sumAmountAfterFees = CDbl(sumAmountAfterFees + dr("AmountAfterFees"))
 
                                     dr("BankCharges") = vhistory(i).ExpBankCharges
