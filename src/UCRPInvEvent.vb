@@ -70,7 +70,8 @@ Public Class UCRPInvEvent
         Dim DrInvEvt As DataRow
         Try
             ' The screen is cleared first so rows from the previous group are not appended to the
-            ' grid; if the service returns no rows, the screen stays blank.
+            ' grid; if the service returns no rows, the screen stays blank but for the group ID
+            ' asked for, which is then a new group's.
             ResetScr()
             Me.DT_InvEvt = FendarenServiceRef.FendarenServices.RadarPortFolioService.GetInvEvtGrpRec(v_sGroupID)
             ' The header fields are taken from the first row only, on the rule that all rows of a
@@ -95,6 +96,8 @@ Public Class UCRPInvEvent
                     DrInvEvt.Item("qEventMainID") = Me.DT_InvEvt.Item(liCtr).qEventMainID
                     Me.DTView.Rows.Add(DrInvEvt)
                 Next
+            ElseIf v_sGroupID <> "" Then
+                cmbEvtGrpID.SetMyValue(v_sGroupID)
             End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

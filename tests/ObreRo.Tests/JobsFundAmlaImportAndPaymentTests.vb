@@ -481,6 +481,24 @@ Public Class JobsFundAmlaImportAndPaymentTests
         Assert.Equal({"0|Book closure|2026-12-21|True"}, saved.Select(Function(r) CStr(r("qEventMainID")) & "|" & CStr(r("EventName")) & "|" & CDate(r("DateEx")).ToString("yyyy-MM-dd") & "|" & IsDBNull(r("ExpiryDate")).ToString()).ToArray())
     End Sub
 
+    ' PORTFOLIO > Investor Event: a group ID no group has yet stays in the box when the box is left, so the new
+    ' group's row is saved under it.
+    <Fact>
+    Public Sub InvestorEventKeepsANewGroupIdWhenTheBoxIsLeft()
+        SignIn()
+        Dim uc As New UCRPInvEvent
+        Dim groupID As String = "EVGN" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpperInvariant()
+        OpenTab(uc, "Investor Event", Sub()
+                                          Dim group As LookUpEdit = Find(Of LookUpEdit)(uc, "cmbEvtGrpID")
+                                          group.EditValue = groupID
+                                          Leave(group)
+                                          Press(uc, "btnAdd")
+                                          ViewOf(uc, "gcPrice").SetRowCellValue(0, "EventName", "Rights issue")
+                                          Press(uc, "btnSave")
+                                      End Sub)
+        Assert.Equal({"Rights issue"}, AppServer.Store.Table("BoAAAInvEventTrn").Select("qEventGroupID = '" & groupID & "'").Select(Function(r) CStr(r("EventName"))).ToArray())
+    End Sub
+
     ' The GL code screen: the trade debtor code typed is checked against the codes of its map code (200), and
     ' the trade creditor list offers those of 300 (but 300400).
     <Fact>
