@@ -438,7 +438,7 @@ Public Class EquityOrderScreensTests
     Private Shared Sub LoadSingleFund(ByVal screen As ObreRo.UcRSOrderSingleFund, ByVal fundCode As String)
         Dim fund = Find(Of FendarenControls.FendarenLookUpEdit)(screen, "CmbFundCode")
         fund.SetMyValue(fundCode)
-        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fund, {EventArgs.Empty})
+        Leave(fund)
     End Sub
 
     ' EQUITY > Single Fund: with the grid sorted by stock, descending, a quantity typed on IHH's row

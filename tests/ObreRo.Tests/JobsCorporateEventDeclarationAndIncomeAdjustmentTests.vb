@@ -11,11 +11,6 @@ Public Class JobsCorporateEventDeclarationAndIncomeAdjustmentTests
         GetType(LookUpEditBase).GetMethod("CommitText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, Nothing)
     End Sub
 
-    ' The editor is left (its Validated handler runs).
-    Private Shared Sub Leave(ByVal editor As Control)
-        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, {EventArgs.Empty})
-    End Sub
-
     ' The rows of a table as text: the columns' values joined by spaces (numbers without trailing zeros).
     Private Shared Function Lines(ByVal table As DataTable, ByVal ParamArray columns() As String) As String()
         Return table.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", columns.Select(Function(c) If(TypeOf r(c) Is Decimal, CDec(r(c)).ToString("0.##", Globalization.CultureInfo.InvariantCulture), Convert.ToString(r(c)))))).ToArray()

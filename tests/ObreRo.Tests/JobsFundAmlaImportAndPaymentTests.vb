@@ -7,10 +7,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 ' each through a screen that shows their answer.
 Public Class JobsFundAmlaImportAndPaymentTests
 
-    Private Shared Sub Leave(ByVal editor As Control)
-        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(editor, {EventArgs.Empty})
-    End Sub
-
     ' Types text into a look-up editor and leaves it (a value its list lacks goes to ProcessNewValue).
     Private Shared Sub TypeInto(ByVal editor As LookUpEdit, ByVal text As String)
         editor.Controls.OfType(Of ComboBox)().First().Text = text

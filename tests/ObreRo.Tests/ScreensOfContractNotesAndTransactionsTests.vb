@@ -743,9 +743,9 @@ Public Class ScreensOfContractNotesAndTransactionsTests
                                                  Press(oUC, "BtnEntry")
                                                  Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Purchase"
                                                  ListAndPick(oUC, "CmbFundCode", "FUND02")
-                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbFundCode"), {EventArgs.Empty})
+                                                 Leave(Find(Of LookUpEdit)(oUC, "CmbFundCode"))
                                                  ListAndPick(oUC, "CmbStockCode", "5347")
-                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbStockCode"), {EventArgs.Empty})
+                                                 Leave(Find(Of LookUpEdit)(oUC, "CmbStockCode"))
                                                  Assert.Equal("MYR", Convert.ToString(Find(Of TextEdit)(oUC, "TxtSettCurrency").EditValue))
                                                  Dim units As CalcEdit = Find(Of CalcEdit)(oUC, "CalcUnitFaceValue")
                                                  units.EditValue = 1000D
@@ -774,9 +774,9 @@ Public Class ScreensOfContractNotesAndTransactionsTests
                                                  Press(oUC, "BtnEntry")
                                                  Find(Of ComboBoxEdit)(oUC, "CmbTranCode").SelectedItem = "Buy Back"
                                                  ListAndPick(oUC, "CmbFundCode", "FUND02")
-                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbFundCode"), {EventArgs.Empty})
+                                                 Leave(Find(Of LookUpEdit)(oUC, "CmbFundCode"))
                                                  ListAndPick(oUC, "CmbStockCode", "5347")
-                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of LookUpEdit)(oUC, "CmbStockCode"), {EventArgs.Empty})
+                                                 Leave(Find(Of LookUpEdit)(oUC, "CmbStockCode"))
                                                  Find(Of CalcEdit)(oUC, "CalcUnitFaceValue").EditValue = 1000D
                                                  Dim price As TextEdit = Find(Of TextEdit)(oUC, "TxtPrice")
                                                  price.EditValue = 2.5D

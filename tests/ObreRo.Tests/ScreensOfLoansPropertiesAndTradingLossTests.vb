@@ -728,7 +728,7 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Try
             OpenTab(uc, "BUY | SELL", Sub()
                                           uc.CmbFundCode.SetMyValue("FUND01")
-                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                          Leave(uc.CmbFundCode)
                                           uc.CmbTranMode.SelectedIndex = 0
                                           uc.TxtStockCode.Text = code
                                           uc.TxtPropertyName.Text = "Menara Refused"
@@ -1709,7 +1709,7 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Try
             OpenTab(uc, "BUY | SELL", Sub()
                                           uc.CmbFundCode.SetMyValue("FUND01")
-                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                          Leave(uc.CmbFundCode)
                                           uc.CmbTranMode.SelectedIndex = 0
                                           uc.TxtStockCode.Text = typed
                                           uc.TxtPropertyName.Text = "Menara Typed"
@@ -1764,10 +1764,10 @@ Public Class ScreensOfLoansPropertiesAndTradingLossTests
         Try
             OpenTab(uc, "BUY | SELL", Sub()
                                           uc.CmbFundCode.SetMyValue("FUND01")
-                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFundCode, {EventArgs.Empty})
+                                          Leave(uc.CmbFundCode)
                                           uc.CmbTranMode.SelectedIndex = 0
                                           uc.CmbFunCurrency.SetMyValue("USD")
-                                          GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.CmbFunCurrency, {EventArgs.Empty})
+                                          Leave(uc.CmbFunCurrency)
                                           shown = uc.TxtExchangeRate.Text
                                       End Sub)
         Finally

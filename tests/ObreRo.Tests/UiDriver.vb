@@ -180,6 +180,11 @@ Public Module UiDriver
         poll.Start()
     End Sub
 
+    ''' <summary>Leaves the editor as the user does: its Validated handlers run.</summary>
+    Public Sub Leave(ByVal editor As Control)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(editor, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Answers the next folder dialog (Mono's folder browser, a window of Windows Forms itself) with that folder.</summary>
     Public Sub ChooseFolder(ByVal folder As String)
         Dim poll As New Timer With {.Interval = 50}
